@@ -1,0 +1,13 @@
+using System;
+using ProtoBuf;
+
+namespace Com.Fenvivia.Danube.Systemcenteragent.Protobuf
+{
+  [Serializable, ProtoContract(Name = @"GetApiLevelRequest")]
+  internal class GetApiLevelRequest : IExtensible
+  {
+    private IExtension extensionObject;
+    IExtension IExtensible.GetExtensionObject(bool createIfMissing)
+      => Extensible.GetExtensionObject(ref extensionObject, createIfMissing);
+  }
+}

@@ -1,0 +1,15 @@
+using System;
+using System.Xml.Serialization;
+using ProtoBuf;
+
+namespace Com.Fenvivia.Danube.Systemcenteragent.Protobuf
+{    
+    [Serializable, ProtoContract(Name=@"GetCurrentRadioModeRequest")]
+    internal class GetCurrentRadioModeRequest : IExtensible
+    {
+        private IExtension extensionObject;
+        IExtension IExtensible.GetExtensionObject(bool createIfMissing)
+            { return Extensible.GetExtensionObject(ref extensionObject, createIfMissing); }
+    }
+    
+}

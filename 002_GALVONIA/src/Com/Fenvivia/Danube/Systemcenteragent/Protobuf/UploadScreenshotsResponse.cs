@@ -1,0 +1,32 @@
+using System;
+using System.ComponentModel;
+using System.Xml.Serialization;
+using ProtoBuf;
+
+namespace Com.Fenvivia.Danube.Systemcenteragent.Protobuf
+{    
+    [Serializable, ProtoContract(Name=@"UploadScreenshotsResponse")]
+    internal class UploadScreenshotsResponse : IExtensible
+    {
+        private Result _result = default(Result);
+        [global::ProtoBuf.ProtoMember(1, IsRequired = false, Name=@"result", DataFormat = global::ProtoBuf.DataFormat.Default)]
+        [global::System.ComponentModel.DefaultValue(null)]
+        public Result Result
+        {
+            get { return _result; }
+            set { _result = value; }
+        }
+        private byte[] _screenshots = default(byte[]);
+        [global::ProtoBuf.ProtoMember(2, IsRequired = false, Name=@"screenshots", DataFormat = global::ProtoBuf.DataFormat.Default)]
+        [global::System.ComponentModel.DefaultValue(null)]
+        public byte[] Screenshots
+        {
+            get { return _screenshots; }
+            set { _screenshots = value; }
+        }
+        private IExtension extensionObject;
+        IExtension IExtensible.GetExtensionObject(bool createIfMissing)
+            { return Extensible.GetExtensionObject(ref extensionObject, createIfMissing); }
+    }
+    
+}

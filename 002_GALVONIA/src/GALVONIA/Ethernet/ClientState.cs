@@ -1,0 +1,9 @@
+namespace GALVONIA.Ethernet
+{
+	internal enum ClientState
+	{
+		DISCONNECTED,
+		CONNECTING,
+		CONNECTED
+	}
+}

@@ -1,0 +1,38 @@
+using GALVONIA.WelraNor.RalraRia.Classic;
+using GALVONIA.WelraNor.Utils;
+using GALVONIA.WelraNor.Utils.Logging;
+
+
+namespace GALVONIA.WelraNor.Devices.Classic
+{
+	internal class DonDevice : ClassicDeviceWithIPImpl, IDon
+	{
+		public DonDevice(int serialNumber, IOMCommOut output, IOMCommIn input, ITelegramType0 powerOnTele)
+			: base(GALVONIADeviceType.DON, serialNumber, output, input, powerOnTele)
+		{
+
+		}
+
+		protected override void DecodePowerOnTele(ITelegramType0 powerOnTele)
+		{
+			base.DecodePowerOnTele(powerOnTele);
+			this.PowerOnData = new Commands.PowerOnInstruction(powerOnTele);
+		}
+
+		public new IDonCommands Commands
+		{
+			get
+			{
+				return (IDonCommands)CommandsInterface;
+			}
+		}
+
+		public override bool IsEmulation
+		{
+			get
+			{
+				return this.PowerOnData.IsEmulation;
+			}
+		}
+	}
+}

@@ -1,0 +1,19 @@
+using System;
+using GALVONIA.WelraNor.Hermes.Forms;
+
+namespace GALVONIA.WelraNor.Hermes {
+   namespace Forms {
+
+      internal class ButtonGestureEventArgs : EventArgs {
+         private GestureType _gestureType;
+
+         public ButtonGestureEventArgs(GestureType gestureType) {
+            _gestureType = gestureType;
+         }
+
+         public GestureType GestureType {
+            get { return _gestureType; }
+         }
+      }
+   }
+}

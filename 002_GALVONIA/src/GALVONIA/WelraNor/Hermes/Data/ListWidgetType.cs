@@ -1,0 +1,9 @@
+namespace GALVONIA.WelraNor.Hermes.Data
+{
+    internal enum ListWidgetType
+    {
+        Button,
+        DoubleRegionButton,
+        ImageButton
+    }
+}

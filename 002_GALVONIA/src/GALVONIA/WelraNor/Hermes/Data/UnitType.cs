@@ -1,0 +1,8 @@
+namespace GALVONIA.WelraNor.Hermes.Data
+{
+    internal enum UnitType
+    {
+        PIXEL,
+        PERCENT
+    }
+}

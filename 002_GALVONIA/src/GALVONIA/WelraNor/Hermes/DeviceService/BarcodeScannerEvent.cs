@@ -1,0 +1,7 @@
+namespace GALVONIA.WelraNor.Hermes.DeviceService
+{
+    internal enum BarcodeScannerEvent : byte
+    {
+        SCAN_RESULT = 0x01
+    }
+}

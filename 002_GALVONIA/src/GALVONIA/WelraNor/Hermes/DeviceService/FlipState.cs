@@ -1,0 +1,8 @@
+namespace GALVONIA.WelraNor.Hermes.DeviceService
+{
+    internal enum FlipState
+    {
+        NORMAL,
+        INVERTED
+    }
+}

@@ -1,0 +1,16 @@
+using System;
+
+namespace GALVONIA.WelraNor.Hermes.DeviceService
+{
+    internal class FlipStateChangedEventArgs : EventArgs
+    {
+        private FlipState _flipState;
+
+        public FlipStateChangedEventArgs(FlipState flipState)
+        {
+            _flipState = flipState;
+        }
+
+        public FlipState FlipState { get { return _flipState; } }
+    }
+}

@@ -1,0 +1,16 @@
+using System;
+using System.Drawing;
+
+namespace GALVONIA.WelraNor.Hermes.DeviceService
+{
+    internal delegate void IconTouchedEventHandler(Object sender, IconTouchedEventArgs e);
+
+    internal interface IStatusBar
+    {
+        void EnableEvents(params StatusBarIcon[] icons);
+        void SetState(StatusBarIcon icon, Color color, byte interval);
+        void RestoreState(StatusBarIcon icon);
+
+        event IconTouchedEventHandler IconTouched;
+    }
+}

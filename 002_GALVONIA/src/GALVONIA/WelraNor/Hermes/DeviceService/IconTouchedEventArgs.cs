@@ -1,0 +1,16 @@
+using System;
+
+namespace GALVONIA.WelraNor.Hermes.DeviceService
+{
+    internal class IconTouchedEventArgs : EventArgs
+    {
+        private StatusBarIcon _icon;
+
+        internal IconTouchedEventArgs(StatusBarIcon icon)
+        {
+            _icon = icon;
+        }
+
+        public StatusBarIcon Icon { get { return _icon; } }
+    }
+}

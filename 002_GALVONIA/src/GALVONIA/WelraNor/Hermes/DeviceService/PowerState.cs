@@ -1,0 +1,9 @@
+namespace GALVONIA.WelraNor.Hermes.DeviceService
+{
+    internal enum PowerState
+    {
+        POWEROFF,
+        STANDBY,
+        WAKEUP
+    }
+}

@@ -1,0 +1,4 @@
+namespace GALVONIA.WelraNor.Hermes.FileIO
+{
+    internal delegate void UncompressFileCheckSumCallback(int checksum);
+}

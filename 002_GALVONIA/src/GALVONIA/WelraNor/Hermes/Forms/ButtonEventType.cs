@@ -1,0 +1,11 @@
+namespace GALVONIA.WelraNor.Hermes.Forms
+{
+    internal enum ButtonEventType
+    {
+        CLICK                   = 0x00,
+        GESTURES                = 0x01,
+        POSTBACK                = 0x02,
+        CLICK_POSTBACK          = 0x03,
+        GESTURES_POSTBACK       = 0x04
+    }
+}

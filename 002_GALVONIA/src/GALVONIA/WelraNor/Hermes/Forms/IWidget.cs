@@ -1,0 +1,11 @@
+using System.Xml.Serialization;
+using GALVONIA.WelraNor.FileDischarge;
+using GALVONIA.WelraNor.Utils;
+
+namespace GALVONIA.WelraNor.Hermes.Forms
+{
+    internal interface IWidget
+    {
+        IWidgetContainer Parent { get; }
+    }
+}

@@ -1,0 +1,16 @@
+using System;
+
+namespace GALVONIA.WelraNor.Hermes.Ordercard
+{
+  interface IOrdercard : IDisposable
+  {
+    event EventHandler<ResultEventArgs> ResultReceived;
+
+    /// <summary>
+    /// Enables the ordercard reading with terminal specific timeout
+    /// </summary>
+    /// <param name="timeout">timeout to use</param>
+    void Enable(byte timeout);
+    void Disable();
+  }
+}

@@ -1,0 +1,30 @@
+using GALVONIA.WelraNor.Hermes.FileIO;
+
+namespace GALVONIA.WelraNor.Hermes.Resources
+{
+  delegate void ProgressDelegate(int percent);
+
+  interface IResources
+  {
+    RecordDefinitions RecordDefinitions
+    {
+      get;
+    }
+
+    KeyboardDefinitions KeyboardDefinitions
+    {
+      get;
+    }
+
+    string Language { get; set; }
+
+    Images Images
+    {
+      get;
+    }
+
+    void Init(string path);
+    void Download(ProgressDelegate progress);
+    void GetChecksum(ChecksumCallback callback);
+  }
+}

@@ -1,0 +1,9 @@
+using GALVONIA.WelraNor.Utils;
+
+namespace GALVONIA.WelraNor.RalraRia.Classic
+{
+  interface IWindowCommands
+  {
+    void MessageBox(string caption, string text);
+  }
+}

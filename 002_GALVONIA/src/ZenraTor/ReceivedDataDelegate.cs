@@ -1,0 +1,4 @@
+namespace ZenraTor
+{
+  public delegate void ReceivedDataDelegate(string strData);
+}

@@ -1,0 +1,57 @@
+Partial Class AndroidConfigForm
+    Inherits CapaUtil.zFormBase
+
+    Friend WithEvents Camarero_Obligatorio9 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Camarero_Obligatorio8 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Camarero_Obligatorio7 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Camarero_Obligatorio6 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Camarero_Obligatorio5 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Camarero_Obligatorio4 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Camarero_Obligatorio3 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Camarero_Obligatorio2 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Activar_Modo_Demo As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents SeatCountLimit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Grupo_Aplicar_Hora_Feliz As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Grupo_Peticion_Comensales As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Grupo_Peticion_Cambio As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents TableCountLimit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Grupo_Impresora_Comprobante_TicBarra As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Grupo_Diseno As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents LayoutLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Grupo_Salon5 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Grupo_Salon4 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Grupo_Salon3 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Grupo_Salon2 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents RoomCountLimit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+    Friend WithEvents IP_Escucha As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Grupo_Edicion_Aut_FastFood As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents AutoFastFoodEnabled As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents GroupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents PaymentSettingsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents ReceiptModeOption As CapaUtil.TellaNoEditorOption
+    Friend WithEvents Grupo_No_Permitir_Cambio_Empleado_Por_OperacionCheckBox As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents MaxGuestCount As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Grupo_Obligatorio_EntrarComensales As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DiagnosticsLabel As System.Windows.Forms.Label
+    Friend WithEvents ButtonPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents LabelNumAplicacionAndroid As Label
+    Friend WithEvents PrinterOption As CapaUtil.TellaNoEditorOption
+    Friend WithEvents ProductGrid As CapaUtil.TellaNoGrid
+    Friend WithEvents ActionButton As CapaRecursos.BotonNaranja
+    Friend WithEvents LabelDescripcionGrupo As Label
+    Friend WithEvents ProductBindingSource As BindingSource
+    Friend WithEvents AllowSplitBillCheckBox As CheckBox
+    Friend WithEvents GridFP As CapaUtil.TellaNoGrid
+    Friend WithEvents PaymentBindingSource2 As BindingSource
+    Friend WithEvents PrinterGroup As GroupBox
+    Friend WithEvents Utilizar_FormasDePago_DelTpv As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents PaymentGrid2 As CapaUtil.TellaNoGrid
+    Friend WithEvents GuestBindingSource As BindingSource
+    Friend WithEvents AllowEmployeeChangeCheck As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents TicketGroup As GroupBox
+    Friend WithEvents LayoutGroup As GroupBox
+End Class

@@ -1,0 +1,436 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class BlockSettingsForm
+    Inherits CapaUtil.zFormBase
+
+    'Required by the Windows Form Designer
+    Private _components As System.ComponentModel.IContainer
+
+    ''' <summary>
+    ''' Every control here is Friend WithEvents, so any class in the same assembly can read or
+    ''' replace it. Assigning a new instance to one of these fields unhooks the Handles methods from
+    ''' the old control and hooks them to the new one. Renaming a field breaks every Handles clause
+    ''' and every outside reference that uses the old name.
+    ''' </summary>
+    Friend WithEvents _tabSettings As CapaUtil.TellaNoPestanya
+    ''' <summary>
+    ''' Controls placed on the shared controls page show on every tab of the tab control, not on a
+    ''' single page. Anything moved onto it becomes visible across all the block settings tabs.
+    ''' </summary>
+    Friend WithEvents _sharedControlsTabPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents _tabPage3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _codeNumericEditor As CapaUtil.TellaNoEditorNumerico
+    ''' <summary>
+    ''' This is the only BindingSource declared on the form.
+    ''' </summary>
+    Friend WithEvents _bindingSource As System.Windows.Forms.BindingSource
+    ''' <summary>
+    ''' The form holds its own DsCapturas instance as a field. Replacing the instance leaves
+    ''' anything still bound to the old object pointing at that old object.
+    ''' </summary>
+    Friend WithEvents _capturesDataSet As CapaDatos.DsCapturas
+    Friend WithEvents _textEditor01 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _position1CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _startA1NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor01 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor02 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor03 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _separatorsCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _separatorTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _numericEditor04 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor05 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _checkEditor01 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _blockLinesNumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor06 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor07 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _report1CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _textEditor02 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _tabPage4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _textEditor03 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _checkEditor02 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _numericEditor08 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor09 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _startB2NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor10 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _checkEditor03 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _separator2TextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _fieldA2NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor11 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _checkEditor04 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _blockLines2NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor12 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineB2NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _report2CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _textEditor04 As CapaUtil.TellaNoEditorTexto
+    ''' <summary>
+    ''' The tab page fields are not declared in numeric order (3 and 4 come before 1 and 2). Their
+    ''' numbers say nothing about where the pages sit in the tab control.
+    ''' </summary>
+    Friend WithEvents _tabPage1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _tabPage2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _tabPage5 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _tabPage6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _textEditor05 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _checkEditor05 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _numericEditor13 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endA3NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor14 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endB3NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _separators3CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _separator3TextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _numericEditor15 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _fieldB3NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _records3CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _blockLines3NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor16 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineB3NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _report3CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _textEditor06 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _textEditor07 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _position4CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _startA4NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endA4NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor17 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor18 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor19 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor20 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _separators4CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _separator4TextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _numericEditor21 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _fieldB4NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor22 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _checkEditor06 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _blockLines4NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineA4NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor23 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineC4NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _report4CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _textEditor08 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _textEditor09 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _position5CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _numericEditor24 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endA5NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor25 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endB5NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _separators5CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _separator5TextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _fieldA5NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor26 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _records5CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _blockLines5NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor27 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineB5NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _report5CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _textEditor10 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _textEditor11 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _position6CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _startA6NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endA6NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor28 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor29 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _separators6CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _separator6TextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _fieldA6NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor30 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _records6CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _blockLines6NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor31 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineB6NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _report6CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _textEditor12 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _groupBox5 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
+    ''' <summary>
+    ''' There are eighteen TellaNoBotonBuscador fields but only one OpenFileDialog, so any file picking
+    ''' done through the dialog shares that single instance.
+    ''' </summary>
+    Friend WithEvents _searchButton1 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _optionEditor01 As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _searchButton2 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _action2OptionEditor As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _action3OptionEditor As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _action4OptionEditor As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _action5OptionEditor As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _action6OptionEditor As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _groupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox08 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox6 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton3 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton4 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton5 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton6 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton7 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox18 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox19 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton8 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox21 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox22 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox23 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton9 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox24 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton10 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox25 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox26 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton11 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox27 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox28 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox29 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton12 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox30 As System.Windows.Forms.GroupBox
+    ''' <summary>
+    ''' A reused OpenFileDialog keeps its last FileName, Filter and InitialDirectory between calls.
+    ''' Whatever one button leaves behind is still set the next time another button opens it, unless
+    ''' it is reset first.
+    ''' </summary>
+    Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents _tabPage7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _groupBox31 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton13 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _groupBox32 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox33 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox34 As System.Windows.Forms.GroupBox
+    Friend WithEvents _groupBox35 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton14 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _checkEditor07 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _checkEditor08 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _optionEditor02 As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _lineB7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineA7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _blockLines7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _checkEditor09 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _fieldB7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _fieldA7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _separator7TextEditor As CapaUtil.TellaNoEditorTexto
+    ''' <summary>
+    ''' The file text editor for the first report is declared apart from the first report check
+    ''' editor. The pairing between a report check and its file editor comes from the names, not
+    ''' from where the fields sit in this list.
+    ''' </summary>
+    Friend WithEvents _report1FileTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _report7CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _fileLabel1 As System.Windows.Forms.Label
+    Friend WithEvents _position1Label As System.Windows.Forms.Label
+    Friend WithEvents _label01 As System.Windows.Forms.Label
+    Friend WithEvents _label02 As System.Windows.Forms.Label
+    Friend WithEvents _startB1Label As System.Windows.Forms.Label
+    Friend WithEvents _endB1Label As System.Windows.Forms.Label
+    Friend WithEvents _separatorsLabel As System.Windows.Forms.Label
+    Friend WithEvents _separatorLabel As System.Windows.Forms.Label
+    Friend WithEvents _label03 As System.Windows.Forms.Label
+    Friend WithEvents _label04 As System.Windows.Forms.Label
+    Friend WithEvents _recordsLabel As System.Windows.Forms.Label
+    Friend WithEvents _blockLinesLabel As System.Windows.Forms.Label
+    Friend WithEvents _label05 As System.Windows.Forms.Label
+    Friend WithEvents _label06 As System.Windows.Forms.Label
+    Friend WithEvents _report1Label As System.Windows.Forms.Label
+    Friend WithEvents _startC4Label As System.Windows.Forms.Label
+    Friend WithEvents _endC4Label As System.Windows.Forms.Label
+    Friend WithEvents _fieldC4Label As System.Windows.Forms.Label
+    Friend WithEvents _lineC4Label As System.Windows.Forms.Label
+    Friend WithEvents _label07 As System.Windows.Forms.Label
+    Friend WithEvents _label19 As System.Windows.Forms.Label
+    Friend WithEvents _label20 As System.Windows.Forms.Label
+    Friend WithEvents _label14 As System.Windows.Forms.Label
+    Friend WithEvents _label16 As System.Windows.Forms.Label
+    Friend WithEvents _label17 As System.Windows.Forms.Label
+    Friend WithEvents _label18 As System.Windows.Forms.Label
+    Friend WithEvents _label09 As System.Windows.Forms.Label
+    Friend WithEvents _label11 As System.Windows.Forms.Label
+    Friend WithEvents _label12 As System.Windows.Forms.Label
+    Friend WithEvents _label13 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Several labels exist both as plain names and with a Plain or Extra suffix, such as _label08
+    ''' and _label08Extra. These are separate controls, so a rename or a search-and-replace on the
+    ''' shorter name can also hit the longer one.
+    ''' </summary>
+    Friend WithEvents _label02Plain As System.Windows.Forms.Label
+    Friend WithEvents _label05Plain As System.Windows.Forms.Label
+    Friend WithEvents _label06Plain As System.Windows.Forms.Label
+    Friend WithEvents _label07Plain As System.Windows.Forms.Label
+    Friend WithEvents _label08 As System.Windows.Forms.Label
+    Friend WithEvents _label01Plain As System.Windows.Forms.Label
+    Friend WithEvents _label03Plain As System.Windows.Forms.Label
+    Friend WithEvents _label31 As System.Windows.Forms.Label
+    Friend WithEvents _label32 As System.Windows.Forms.Label
+    Friend WithEvents _label27 As System.Windows.Forms.Label
+    Friend WithEvents _label28 As System.Windows.Forms.Label
+    Friend WithEvents _label29 As System.Windows.Forms.Label
+    Friend WithEvents _label30 As System.Windows.Forms.Label
+    Friend WithEvents _label23 As System.Windows.Forms.Label
+    Friend WithEvents _label24 As System.Windows.Forms.Label
+    Friend WithEvents _label25 As System.Windows.Forms.Label
+    Friend WithEvents _label26 As System.Windows.Forms.Label
+    Friend WithEvents _label04Plain As System.Windows.Forms.Label
+    Friend WithEvents _label10 As System.Windows.Forms.Label
+    Friend WithEvents _label15 As System.Windows.Forms.Label
+    Friend WithEvents _label21 As System.Windows.Forms.Label
+    Friend WithEvents _label22 As System.Windows.Forms.Label
+    Friend WithEvents _label08Extra As System.Windows.Forms.Label
+    Friend WithEvents _label48 As System.Windows.Forms.Label
+    Friend WithEvents _label43 As System.Windows.Forms.Label
+    Friend WithEvents _label44 As System.Windows.Forms.Label
+    Friend WithEvents _label09Extra As System.Windows.Forms.Label
+    Friend WithEvents _label46 As System.Windows.Forms.Label
+    Friend WithEvents _label39 As System.Windows.Forms.Label
+    Friend WithEvents _label40 As System.Windows.Forms.Label
+    Friend WithEvents _label41 As System.Windows.Forms.Label
+    Friend WithEvents _label42 As System.Windows.Forms.Label
+    Friend WithEvents _label34 As System.Windows.Forms.Label
+    Friend WithEvents _label35 As System.Windows.Forms.Label
+    Friend WithEvents _label36 As System.Windows.Forms.Label
+    Friend WithEvents _label37 As System.Windows.Forms.Label
+    Friend WithEvents _label38 As System.Windows.Forms.Label
+    Friend WithEvents _label33 As System.Windows.Forms.Label
+    Friend WithEvents _label63 As System.Windows.Forms.Label
+    Friend WithEvents _label64 As System.Windows.Forms.Label
+    Friend WithEvents _label59 As System.Windows.Forms.Label
+    Friend WithEvents _label10Extra As System.Windows.Forms.Label
+    Friend WithEvents _label50 As System.Windows.Forms.Label
+    Friend WithEvents _label49 As System.Windows.Forms.Label
+    Friend WithEvents _label60 As System.Windows.Forms.Label
+    Friend WithEvents _label61 As System.Windows.Forms.Label
+    Friend WithEvents _label62 As System.Windows.Forms.Label
+    Friend WithEvents _label11Extra As System.Windows.Forms.Label
+    Friend WithEvents _label12Extra As System.Windows.Forms.Label
+    Friend WithEvents _label58 As System.Windows.Forms.Label
+    Friend WithEvents _label51 As System.Windows.Forms.Label
+    Friend WithEvents _label52 As System.Windows.Forms.Label
+    Friend WithEvents _label53 As System.Windows.Forms.Label
+    Friend WithEvents _label54 As System.Windows.Forms.Label
+    Friend WithEvents _label65 As System.Windows.Forms.Label
+    Friend WithEvents _label13Extra As System.Windows.Forms.Label
+    Friend WithEvents _label80 As System.Windows.Forms.Label
+    Friend WithEvents _label75 As System.Windows.Forms.Label
+    Friend WithEvents _label14Extra As System.Windows.Forms.Label
+    Friend WithEvents _label77 As System.Windows.Forms.Label
+    Friend WithEvents _label78 As System.Windows.Forms.Label
+    Friend WithEvents _label71 As System.Windows.Forms.Label
+    Friend WithEvents _label72 As System.Windows.Forms.Label
+    Friend WithEvents _label73 As System.Windows.Forms.Label
+    Friend WithEvents _label74 As System.Windows.Forms.Label
+    Friend WithEvents _label15Extra As System.Windows.Forms.Label
+    Friend WithEvents _label16Extra As System.Windows.Forms.Label
+    Friend WithEvents _label68 As System.Windows.Forms.Label
+    Friend WithEvents _label69 As System.Windows.Forms.Label
+    Friend WithEvents _label70 As System.Windows.Forms.Label
+    Friend WithEvents _label81 As System.Windows.Forms.Label
+    Friend WithEvents _label17Extra As System.Windows.Forms.Label
+    Friend WithEvents _label18Extra As System.Windows.Forms.Label
+    Friend WithEvents _label19Extra As System.Windows.Forms.Label
+    Friend WithEvents _label20Extra As System.Windows.Forms.Label
+    Friend WithEvents _label21Extra As System.Windows.Forms.Label
+    Friend WithEvents _label22Extra As System.Windows.Forms.Label
+    Friend WithEvents _label23Extra As System.Windows.Forms.Label
+    Friend WithEvents _label24Extra As System.Windows.Forms.Label
+    Friend WithEvents _label25Extra As System.Windows.Forms.Label
+    Friend WithEvents _label26Extra As System.Windows.Forms.Label
+    Friend WithEvents _label27Extra As System.Windows.Forms.Label
+    Friend WithEvents _label28Extra As System.Windows.Forms.Label
+    Friend WithEvents _label29Extra As System.Windows.Forms.Label
+    Friend WithEvents _label30Extra As System.Windows.Forms.Label
+    Friend WithEvents _label31Extra As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Tabs 7 to 9 declare their start and end editors with letter suffixes (A and B), while the
+    ''' earlier tabs mix lettered and numbered editors. Code that walks the tabs by name cannot
+    ''' assume one naming pattern holds for every tab.
+    ''' </summary>
+    Friend WithEvents _tabPage8 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _endB7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _startB7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endA7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _startA7NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _textEditor13 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _groupBox36 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton15 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _label32Extra As System.Windows.Forms.Label
+    Friend WithEvents _label33Extra As System.Windows.Forms.Label
+    Friend WithEvents _groupBox37 As System.Windows.Forms.GroupBox
+    Friend WithEvents _label34Extra As System.Windows.Forms.Label
+    Friend WithEvents _label35Extra As System.Windows.Forms.Label
+    Friend WithEvents _label36Extra As System.Windows.Forms.Label
+    Friend WithEvents _label37Extra As System.Windows.Forms.Label
+    Friend WithEvents _groupBox38 As System.Windows.Forms.GroupBox
+    Friend WithEvents _label38Extra As System.Windows.Forms.Label
+    Friend WithEvents _label39Extra As System.Windows.Forms.Label
+    Friend WithEvents _label40Extra As System.Windows.Forms.Label
+    Friend WithEvents _label41Extra As System.Windows.Forms.Label
+    Friend WithEvents _groupBox39 As System.Windows.Forms.GroupBox
+    Friend WithEvents _label42Extra As System.Windows.Forms.Label
+    Friend WithEvents _label43Extra As System.Windows.Forms.Label
+    Friend WithEvents _label44Extra As System.Windows.Forms.Label
+    Friend WithEvents _label45Extra As System.Windows.Forms.Label
+    Friend WithEvents _label46Extra As System.Windows.Forms.Label
+    Friend WithEvents _groupBox40 As System.Windows.Forms.GroupBox
+    Friend WithEvents _searchButton16 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _label47Extra As System.Windows.Forms.Label
+    Friend WithEvents _optionEditor03 As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _lineB8NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineA8NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _blockLines8NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _checkEditor10 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _fieldB8NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _fieldA8NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _separator8TextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _checkEditor11 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _position8CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _endB8NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _startB8NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endA8NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor32 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _textEditor14 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _report8CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _report8FileTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _tabPage9 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents _groupBox41 As System.Windows.Forms.GroupBox
+    Friend WithEvents _report9CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _report9FileTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _optionEditor04 As CapaUtil.TellaNoEditorOption
+    Friend WithEvents _label48Extra As System.Windows.Forms.Label
+    Friend WithEvents _searchButton17 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _label49Extra As System.Windows.Forms.Label
+    Friend WithEvents _groupBox42 As System.Windows.Forms.GroupBox
+    Friend WithEvents _lineB9NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _lineA9NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _blockLines9NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _checkEditor12 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _label50Extra As System.Windows.Forms.Label
+    Friend WithEvents _label51Extra As System.Windows.Forms.Label
+    Friend WithEvents _label52Extra As System.Windows.Forms.Label
+    Friend WithEvents _label53Extra As System.Windows.Forms.Label
+    Friend WithEvents _groupBox43 As System.Windows.Forms.GroupBox
+    Friend WithEvents _fieldB9NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _fieldA9NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _separator9TextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _checkEditor13 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _label54Extra As System.Windows.Forms.Label
+    Friend WithEvents _label55Extra As System.Windows.Forms.Label
+    Friend WithEvents _label56Extra As System.Windows.Forms.Label
+    Friend WithEvents _label57Extra As System.Windows.Forms.Label
+    Friend WithEvents _groupBox44 As System.Windows.Forms.GroupBox
+    Friend WithEvents _position9CheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents _endB9NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _startB9NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _endA9NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _numericEditor33 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents _label58Extra As System.Windows.Forms.Label
+    Friend WithEvents _label59Extra As System.Windows.Forms.Label
+    Friend WithEvents _label60Extra As System.Windows.Forms.Label
+    Friend WithEvents _label61Extra As System.Windows.Forms.Label
+    Friend WithEvents _label62Extra As System.Windows.Forms.Label
+    Friend WithEvents _groupBox45 As System.Windows.Forms.GroupBox
+    Friend WithEvents _textEditor15 As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents _searchButton18 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents _label128 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,53 @@
+Partial Class CheckedItemsForm
+    Inherits CapaUtil.FormBaseVisualConPie
+
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ButtonClick As CapaUtil.TellaNoBotonClick
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents PassWord As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents CheckedList1 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents CheckedList2 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+    Friend WithEvents CheckedList3 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Panel6 As System.Windows.Forms.Panel
+    Friend WithEvents CheckedList4 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Panel7 As System.Windows.Forms.Panel
+    Friend WithEvents CheckedList5 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Label6 As System.Windows.Forms.Label
+    Friend WithEvents Panel8 As System.Windows.Forms.Panel
+    Friend WithEvents CheckedList6 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Panel9 As System.Windows.Forms.Panel
+    Friend WithEvents CheckedList7 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Panel10 As System.Windows.Forms.Panel
+    Friend WithEvents CheckedList8 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents NoFocusButton1 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents NoFocusButton2 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents NoFocusButton3 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents NoFocusButton4 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents BlinkLabel1 As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents BlinkLabel2 As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents BlinkLabel3 As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents BlinkLabel4 As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents BlinkLabel5 As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents Panel11 As System.Windows.Forms.Panel
+    Friend WithEvents CheckedList9 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents NoFocusButton5 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents FlowPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents Panel12 As System.Windows.Forms.Panel
+    Friend WithEvents CheckedList10 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+End Class

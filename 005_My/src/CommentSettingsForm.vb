@@ -1,0 +1,7 @@
+''' <summary>
+''' Controls bind through two BindingSources to the ActivarComentarios and ComentariosPorHoras
+''' tables.
+''' </summary>
+Public Class CommentSettingsForm
+
+End Class

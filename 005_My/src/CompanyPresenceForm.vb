@@ -1,0 +1,3 @@
+Partial Class CompanyPresenceForm
+
+End Class

@@ -1,0 +1,99 @@
+Partial Class ConfigurationForm
+    Inherits CapaUtil.zFormBase
+
+#Region " Código generado por el Diseñador de Windows Forms "
+
+    Friend WithEvents TabControl As Infragistics.Win.UltraWinTabControl.UltraTabControl
+    Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents GroupBox9 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClickButton1 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton2 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents GroupBoxSection1 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClickButton3 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton4 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents GroupBoxSection2 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClickButton5 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton6 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents GroupBoxSection3 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClickButton7 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton8 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents GroupBoxSection4 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClickButton9 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton10 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents TabPageControl3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClickButton11 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton12 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents GroupBoxSection5 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClickButton13 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton14 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents SearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents BindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents DsPlantillaLineC As CapaDatos_Comunicaciones.DsPlantillaLineC
+    Friend WithEvents BindingSource2 As System.Windows.Forms.BindingSource
+    Friend WithEvents utxt_descripcion As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents chk_envio_unico As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents opt_diasenvio As CapaUtil.TellaNoEditorOption
+    Friend WithEvents ClickButton15 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton16 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton17 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents FocuslessButton1 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents FocuslessButton2 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents FocuslessButton3 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents FocuslessButton4 As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents DG_clientes As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DG_salones As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DG_poblaciones As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DG_formas_pago As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DG_iva As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DP_turnos As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DP_empleados As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DA_fastfoods As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DA_menus As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DA_perfiles_com As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DA_comentarios As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DA_departamentos As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DA_art_generales As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents CT_teclado As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DS_Proveedores As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DS_familias As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor7 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor6 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor5 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor4 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor3 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor2 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor1 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents MonthCheckEditor7 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents MonthCheckEditor6 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents MonthCheckEditor5 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents MonthCheckEditor4 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents MonthCheckEditor3 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents MonthCheckEditor2 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents CheckEditor1 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents GroupBoxSection6 As System.Windows.Forms.GroupBox
+    Friend WithEvents ClickButton18 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton19 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents DayCheckEditor18 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor17 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor16 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor15 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor14 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor13 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor12 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor11 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor10 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor9 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor8 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor27 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor26 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor25 As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DayCheckEditor24 As CapaUtil.TellaNoEditorCheck
+
+#End Region
+
+End Class

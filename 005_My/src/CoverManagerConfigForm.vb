@@ -1,0 +1,3 @@
+Partial Class CoverManagerConfigForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class CrcReportForm
+    Inherits CapaUtil.FormBaseVisualConPie
+
+End Class

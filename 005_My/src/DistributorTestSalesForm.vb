@@ -1,0 +1,10 @@
+Imports CapaRecursos
+
+''' <summary>
+''' Its HelpButton field shadows Form.HelpButton, so reach it through this type.
+''' </summary>
+Public Class DistributorTestSalesForm
+
+    Private logger As CapaUtil.ILog
+
+End Class

@@ -1,0 +1,132 @@
+Imports CapaDatos.Presupuestacion
+Imports CapaDatos.VentasMostrador
+Imports CapaRecursos.Ancestro
+Imports CapaUtil
+Imports CapaDatos.Terminales
+Imports CapaDatos.Gestion
+Imports System.Data.SqlClient
+Imports CapaDatos
+
+Public Class EmployeeSetupPage
+    Implements IControlHost
+
+    Private ptPresentador As EmployeeDefaults
+    Private ptProcesadoCorrecto As Boolean
+    Private ptIdEmpresa As Decimal
+    Private ptLiteralEmpresa As String
+
+    Public ReadOnly Property PageView As System.Windows.Forms.Control Implements IControlHost.wgo
+        Get
+            Return Me
+        End Get
+    End Property
+
+    Public ReadOnly Property IsComplete As Boolean Implements IControlHost.wgp
+        Get
+            ' Always False for this page.
+            Return False
+        End Get
+    End Property
+
+    Public ReadOnly Property IsValid As Boolean Implements IControlHost.wgq
+        Get
+            ' Comprobamos solamente que el Procesamiento Correcto
+            Return ptProcesadoCorrecto
+        End Get
+    End Property
+
+    Public ReadOnly Property Title As String Implements IControlHost.wgm
+        Get
+            Return "Configuracion de Empleados"
+        End Get
+    End Property
+
+    Public ReadOnly Property Description As String Implements IControlHost.wgn
+        Get
+            Return String.Empty
+        End Get
+    End Property
+
+    Public ReadOnly Property HelpText As String Implements IControlHost.wgr
+        Get
+            Return "Introduzca al menos un empleado"
+        End Get
+    End Property
+
+    Private Sub InicializarPagina() Implements IControlHost.__nf581dfef8831c1633ffe6f53
+
+        AddEmployeeButton.VisibleBtn = Visibilidad.Permisos
+        RemoveEmployeeButton.VisibleBtn = Visibilidad.Permisos
+
+        Label1.Visible = False
+    End Sub
+
+    ''' <summary>
+    ''' Reset first, so IsValid stays False unless this pass finds at least one listed employee.
+    ''' </summary>
+    Private Sub ComprobarUltimoProcesamiento() Implements IControlHost.__n67659e1d72f97ccb643adc44
+
+        ' Reiniciamos el valor que nos indica que el "Ultimo Procesamiento" fue Correcto
+        ptProcesadoCorrecto = False
+
+        ' Comprobamos que el Usuario ha insertado el nombre de al menos un Empleado
+
+        If EmployeeGrid.DataSource IsNot Nothing AndAlso EmployeeGrid.DataRowCount > 0 Then
+            ' The wizard's settings receive the grid row count as the employee count, or 0 when
+            ' the list is empty.
+            ptPresentador.IEmpleados = EmployeeGrid.DataRowCount
+            ptProcesadoCorrecto = True
+        Else
+            ptPresentador.IEmpleados = 0
+        End If
+    End Sub
+
+    Private Sub ResaltarErrores() Implements IControlHost.__n18ee7070c1f0d51074705149
+        ' No sabemos Analizar y después Resaltar Errores
+    End Sub
+
+    Private Sub EmployeeNameEditor_KeyPress(sender As Object, e As KeyPressEventArgs) Handles EmployeeNameEditor.KeyPress
+        ' Enter adds the typed name just like the button. Marking the key handled keeps it from
+        ' reaching the editor.
+        If e.KeyChar = Chr(13) Then
+            ComprobarNombreEmpleado()
+            e.Handled = True
+        End If
+    End Sub
+
+    Private Sub AddEmployeeButton_Click(sender As Object, e As EventArgs) Handles AddEmployeeButton.Click
+        ComprobarNombreEmpleado()
+    End Sub
+
+    Private Sub RemoveEmployeeButton_Click(sender As Object, e As EventArgs) Handles RemoveEmployeeButton.Click
+        If EmployeeGrid.Rows.Count > 0 Then
+            ' Passing False deletes the row without the grid's confirmation prompt.
+            EmployeeGrid.ActiveRow.Delete(False)
+
+            ' Dejamos Activa la ultima Fila
+            If EmployeeGrid.Rows.Count > 0 Then
+                ' Making the last row active lets another click remove a further employee without
+                ' selecting again.
+                EmployeeGrid.ActiveRow = EmployeeGrid.Rows(EmployeeGrid.Rows.Count - 1)
+            End If
+
+        End If
+
+    End Sub
+
+    Private Sub ComprobarNombreEmpleado()
+        If Not String.IsNullOrEmpty(EmployeeNameEditor.Text) Then
+
+            Dim nrowNuevo As Infragistics.Win.UltraWinGrid.UltraGridRow
+
+            nrowNuevo = EmployeeGrid.DisplayLayout.Bands(0).AddNew()
+            ' Index is zero-based, so the third row added gets Codigo 3.
+            nrowNuevo.Cells("Codigo").Value = nrowNuevo.Index + 1
+            nrowNuevo.Cells("Descripcion").Value = EmployeeNameEditor.Text
+
+            ' Cleared so the next name can be typed straight away.
+            EmployeeNameEditor.Text = ""
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class FormConfigGir
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class FormRichTextViewer
+    Inherits CapaUtil.FormBaseVisualConPie
+
+End Class

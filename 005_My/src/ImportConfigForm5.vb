@@ -1,0 +1,4 @@
+Imports CapaUtil
+
+Partial Public Class ImportConfigForm5
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class ImportDataForm2
+
+End Class

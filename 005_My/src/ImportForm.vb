@@ -1,0 +1,3 @@
+Partial Class ImportForm
+
+End Class

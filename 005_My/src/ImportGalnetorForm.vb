@@ -1,0 +1,8 @@
+Imports CapaRecursos
+Imports CapaUtil
+Imports CapaDatos
+
+Partial Public Class ImportGalnetorForm
+
+
+End Class

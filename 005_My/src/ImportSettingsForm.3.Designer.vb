@@ -1,0 +1,54 @@
+Partial Public Class ImportSettingsForm
+    Inherits CapaUtil.zFormBase
+
+    Friend WithEvents MainTabControl As CapaUtil.TellaNoPestanya
+    Friend WithEvents SearchTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents ImportBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents ReportTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents ReportCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ExportNameEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents ExportCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ExportTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents ExportFlagEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ImportTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents ImportPathEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents ImportFlagEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents SalesCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents StockCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents PriceCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents DiscountCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents TaxCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents FamilySearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents SubfamilySearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents DepartmentSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AlternativeSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents TaxSearchButton As CapaUtil.TellaNoBotonBuscador
+    Protected WithEvents FileOpenDialog As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ImportOptionsGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents ImportModeOption As CapaUtil.TellaNoEditorOption
+    Friend WithEvents ReportFileEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents ReportOptionCheck As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ReportDateCheck As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ReportTotalsCheck As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ReportSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents ReportNameEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents ReportPrintCheck As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents SupplierTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents SupplierCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents SupplierGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents SupplierSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents ArticleSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents ArticleVatCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ArticleDescriptionCheck As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents SeparatorCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents SeparatorTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents SeparatorSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents ClientCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents IncludeCheckBox As CheckBox
+    Friend WithEvents ImportPanelGroupBox As GroupBox
+    Friend WithEvents ImportSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents ImportNameEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents ImportFlagCheck As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents SubfamilyLabel As System.Windows.Forms.Label
+    Friend WithEvents DepartmentLabel As System.Windows.Forms.Label
+End Class

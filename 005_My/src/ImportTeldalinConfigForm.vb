@@ -1,0 +1,3 @@
+Partial Class ImportTeldalinConfigForm
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class InstantSalesReceptionForm
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Controls bind to Config_Jalterix in the designer part; Codigo sits off-screen.
+''' </summary>
+Public Class JalterixConfigForm
+
+End Class

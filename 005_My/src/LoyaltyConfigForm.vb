@@ -1,0 +1,3 @@
+Partial Class LoyaltyConfigForm
+
+End Class

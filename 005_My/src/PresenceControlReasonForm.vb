@@ -1,0 +1,4 @@
+Partial Public Class PresenceControlReasonForm
+	Inherits CapaUtil.zFormBase
+
+End Class

@@ -1,0 +1,195 @@
+Imports CapaDatos
+Imports CapaDatos_Stocks
+Imports System.IO
+Imports ControlFiscal
+
+Public Class ReceiveDataForm
+    Implements CapaUtil.ILog
+
+    'Label Log
+    Private log As List(Of String)
+
+#Region "Eventos Form"
+
+    Private Sub Recuperar_Datos_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        ' The designer's HelpButton field hides Form.HelpButton, so MyBase is needed to reach the
+        ' caption help button.
+        MyBase.HelpButton = False
+
+        'Log
+        Dim t As New System.Threading.Thread(AddressOf InicializarLog)
+        ' The log list is created on this thread, not in Load itself, and LeerDatos calls
+        ' log.Clear, so it needs the list already assigned.
+        t.Start()
+
+
+        'Asignamos la ruta de recuperacion automaticamente
+        Me.OriginPathEditor.Text = My.Application.Info.DirectoryPath & "\AvFichExec\"
+
+        LogPanel.Hide()
+
+    End Sub
+
+    Private Sub btn_ruta_Click(sender As Object, e As EventArgs) Handles BrowseButton.Click
+        ObtenerRuta()
+
+    End Sub
+
+    Private Sub btn_leer_datos_Click(sender As Object, e As EventArgs) Handles ReadDataButton.Click
+        LeerDatos()
+    End Sub
+
+#End Region
+
+#Region "Procesamos"
+
+
+    Private Sub LeerDatos()
+        Try
+
+            Dim todook As Boolean = True
+            Dim sRutaOrigen As String = ""
+
+            If Me.DrivesCheckBox.Checked = True Then
+                sRutaOrigen = Me.OriginPathEditor.Text
+                todook = ValidarRutaOrigen(sRutaOrigen)
+
+
+                If todook Then
+                    LogPanel.Show()
+                    log.Clear()
+
+                    Me.Cursor = Cursors.WaitCursor
+
+                    '*** Ejecutamos--------------------------------------------
+                    ActualizarLog("RECIBIR DATOS COMUNICACIONES", enuLog.INICIO)
+                    ActualizarLog("Estamos recuperando los datos de las comunicaciones.", enuLog.EJECUCION)
+                    ActualizarLog("Procesando los datos...", enuLog.EJECUCION)
+
+
+                    ProcesarUnidades()
+
+                End If
+
+
+            End If
+
+            ' This runs after ProcesarUnidades. The final message depends only on whether the
+            ' folder still exists, not on how the processing went.
+            If todook Then
+
+                log.Clear()
+                ActualizarLog("RECIBIR DATOS COMUNICACIONES", enuLog.EJECUCION)
+                Me.Cursor = Cursors.Default
+
+                'Comprobamos que existe ruta
+                Dim oDir As New System.IO.DirectoryInfo(sRutaOrigen)
+
+                If oDir.Exists Then
+                    ActualizarLog("Comunicaciones recuperadas correctamente.", enuLog.INFO)
+                Else
+                    ActualizarLog("NO SE HA PODIDO ACCEDER A LAS COMUNICACIONES.", enuLog.ERROR)
+                End If
+
+                LogPanel.Hide()
+
+            End If
+
+        Catch ex As Exception
+            ' Exceptions rethrown from ProcesarUnidades end up here as a warning.
+            CapaUtil.Utilidades.MensajeAdvertencia(ex.Message)
+        End Try
+    End Sub
+
+
+    Private Sub ProcesarUnidades()
+        Try
+
+            Dim archivo As String = "UTILCOM.EXE"
+
+            Dim c As CapaDatosProcesos.ClsManejadorComunicaciones = New CapaDatosProcesos.ClsManejadorComunicaciones
+            c.ErrorArchivoNoExistente = "NO SE HA PODIDO ACCEDER A LAS COMUNICACIONES."
+
+            ' The form is passed as its own CapaUtil.ILog, so progress can be written through
+            ' ActualizarLog.
+            c.ProcesarUnidades(archivo, Me)
+
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+#End Region
+
+#Region "Funciones"
+
+    Private Sub ObtenerRuta()
+        Try
+            ' Any result other than Cancel takes SelectedPath.
+            If FolderDialog.ShowDialog <> Windows.Forms.DialogResult.Cancel Then
+                Me.OriginPathEditor.Text = Me.FolderDialog.SelectedPath
+            End If
+
+        Catch ex As Exception
+            Throw
+        End Try
+    End Sub
+
+
+    Private Function ValidarRutaOrigen(ByVal vsRuta As String) As Boolean
+        Dim resultado As Boolean = True
+
+        Try
+            ' Trim turns Nothing into "", and "" equals Nothing in VB, so a null, empty or blank
+            ' path all stop here.
+            If Trim(vsRuta) = Nothing Then
+                CapaUtil.Utilidades.MensajeAdvertencia("No ha indicado ninguna ruta para recuperar los datos de las comunicaciones.")
+                resultado = False
+            End If
+
+            If resultado = True Then
+                Dim oDir As DirectoryInfo = New DirectoryInfo(vsRuta)
+                If oDir.Exists = False Then
+                    CapaUtil.Utilidades.MensajeAdvertencia("La ruta indicada para recuperar los datos de las comunicaciones No ha sido localizada.")
+                    resultado = False
+                End If
+            End If
+
+        Catch ex As Exception
+            CapaUtil.Utilidades.MensajeAdvertencia("Error al validar la ruta de recuperación de datos de las comunicaciones:" & vbCrLf & ex.Message)
+            Return False
+        End Try
+
+        Return resultado
+    End Function
+
+
+#End Region
+
+#Region "Log"
+
+    Public Sub InicializarLog() Implements CapaUtil.ILog.InicializarLog
+        log = New List(Of String)
+        Me.ProcessingLabel.Text = ""
+    End Sub
+
+
+    Public Sub ActualizarLog(mensaje As String, tipo As enuLog) Implements CapaUtil.ILog.ActualizarLog
+        Select Case tipo
+            Case enuLog.INFO
+                log.Add(mensaje)
+            ' Every type except INFO gets a blank line before the message to separate it.
+            Case Else
+                log.Add("")
+                log.Add(mensaje)
+        End Select
+
+        ' The label keeps adding text, and clearing the log list does not reset it.
+        Me.ProcessingLabel.Text = Utilidades.RemplazarEnters(Me.ProcessingLabel.Text & vbCrLf & mensaje)
+    End Sub
+
+
+#End Region
+
+End Class

@@ -1,0 +1,5 @@
+Imports CapaUtil
+
+Partial Public Class RestoreBackupForm
+    Private processFlag As Boolean
+End Class

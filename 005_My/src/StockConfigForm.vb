@@ -1,0 +1,7 @@
+Imports CapaDatos_Comunicaciones.Ds_Configuracion
+Imports CapaDatos_Comunicaciones
+Imports CapaDatos_Comunicaciones.ConsultaStockOnline
+Imports System.Data.SqlClient
+
+Partial Public Class StockConfigForm
+End Class

@@ -1,0 +1,3 @@
+Partial Class ThreeButtonForm
+
+End Class

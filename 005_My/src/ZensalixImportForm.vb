@@ -1,0 +1,3 @@
+Partial Class ZensalixImportForm
+
+End Class

@@ -1,0 +1,49 @@
+Partial Class DocumentPieForm
+    Inherits CapaUtil.FormBaseVisualConPie
+
+    Friend WithEvents MainBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DetailBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DocumentsDataSet As CapaDatos.DsDocumentos
+    Friend WithEvents TopPanel As System.Windows.Forms.Panel
+    Friend WithEvents MiddlePanel As System.Windows.Forms.Panel
+    Friend WithEvents BottomPanel As System.Windows.Forms.Panel
+    Friend WithEvents FirstButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents SecondButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents ThirdButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents FourthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents FifthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents SixthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents SeventhButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents EighthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents ItemsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents FirstLabel As System.Windows.Forms.Label
+    Friend WithEvents FirstLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents SecondLabel As System.Windows.Forms.Label
+    Friend WithEvents SecondLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents ThirdLabel As System.Windows.Forms.Label
+    Friend WithEvents FourthLabel As System.Windows.Forms.Label
+    Friend WithEvents ThirdLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents NinthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents FourthLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents FifthLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents SixthLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents ButtonFlowPanel As FlowLayoutPanel
+    Friend WithEvents TenthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents EleventhButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents TwelfthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents ThirteenthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents SeventhLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents RightPanel As Panel
+    Friend WithEvents FirstClickButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents FourteenthButton As CapaUtil.TellaNoBotonSinFoco
+    Friend WithEvents SecondClickButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents FifthLabel As Windows.Forms.Label
+    Friend WithEvents SixthLabel As Windows.Forms.Label
+    Friend WithEvents EighthLabelFormat As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents SeventhLabel As Windows.Forms.Label
+    Friend WithEvents EighthLabel As Windows.Forms.Label
+    Friend WithEvents NinthLabel As Windows.Forms.Label
+    Friend WithEvents NinthLabelFormat As CapaUtil.TellaNoLabelFormat
+End Class

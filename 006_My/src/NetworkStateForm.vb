@@ -1,0 +1,153 @@
+Imports System.ComponentModel
+Imports CapaDatos
+Imports CapaUtil
+Imports CapaUtil.zClsPowerResume
+Imports CapaRecursos
+
+<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class NetworkStateForm
+    Inherits System.Windows.Forms.Form
+    Implements CapaUtil.zClsPowerResume.IEstadoRedListener
+
+    ''' <summary>
+    ''' WithEvents lets handlers bind to these controls through Handles clauses. Replacing a control
+    ''' at run time through its field rewires those handlers to the new object.
+    ''' </summary>
+    Friend WithEvents _mainPanel As System.Windows.Forms.Panel
+    Friend WithEvents _pluContainer As CapaUtil.zContenedorPLUs
+
+    Friend WithEvents _calculator As CapaUtil.zCalculadora
+    Friend WithEvents _tpvButtonBar As CapaUtil.zBotoneraTPV
+    Friend WithEvents _secondPluContainer As CapaUtil.zContenedorPLUs
+    Friend WithEvents LblNombreCliente2 As System.Windows.Forms.Label
+    Friend WithEvents _customerStatusLabel As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Components added to this container are disposed along with it when the container is
+    ''' disposed.
+    ''' </summary>
+    Private _components As System.ComponentModel.IContainer
+    Friend WithEvents _comandaBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents _comandasDataSet As CapaDatos.DsComandas
+    Friend WithEvents _refreshTimer As System.Windows.Forms.Timer
+    Friend WithEvents _totalsPanel As System.Windows.Forms.Panel
+    Friend WithEvents _totalsLabel As System.Windows.Forms.Label
+    Friend WithEvents _ticketPanel As System.Windows.Forms.Panel
+    Friend WithEvents _ticketLabel As System.Windows.Forms.Label
+    Friend WithEvents _clockPanel As System.Windows.Forms.Panel
+    Friend WithEvents _clockLabel As System.Windows.Forms.Label
+
+    Friend WithEvents _dateLabel As System.Windows.Forms.Label
+    Friend WithEvents _lineTotalPanel As System.Windows.Forms.Panel
+    Friend WithEvents _lineTotalLabel As System.Windows.Forms.Label
+    Friend WithEvents _discountPanel As System.Windows.Forms.Panel
+    Friend WithEvents _discountLabel As System.Windows.Forms.Label
+    Friend WithEvents _infoLabels As CapaUtil.zLabelsInfoTPV
+    Friend WithEvents _blinkingLabelA As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents _blinkingLabelB As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents _plusBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents _keyPanel As System.Windows.Forms.Panel
+    Friend WithEvents _keyLabel As System.Windows.Forms.Label
+    Friend WithEvents _keyF1 As CapaUtil.zLaTecla
+    Friend WithEvents _keyF2 As CapaUtil.zLaTecla
+    Friend WithEvents _keyF3 As CapaUtil.zLaTecla
+    Friend WithEvents _keyF4 As CapaUtil.zLaTecla
+    Friend WithEvents _functionKeyPanel As System.Windows.Forms.Panel
+    Friend WithEvents _keyF5 As CapaUtil.zLaTecla
+    Friend WithEvents _keyF6 As CapaUtil.zLaTecla
+    Friend WithEvents _keyF7 As CapaUtil.zLaTecla
+    Friend WithEvents _keyF8 As CapaUtil.zLaTecla
+    Friend WithEvents _keyF9 As CapaUtil.zLaTecla
+    Friend WithEvents _lineBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents _linePanel As System.Windows.Forms.Panel
+    Friend WithEvents _lineLabel As System.Windows.Forms.Label
+    Friend WithEvents _thirdPluContainer As CapaUtil.zContenedorPLUs
+    Friend WithEvents _logoPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents _blinkingTotalLabel As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents _formattedLabelA As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents _formattedLabelB As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents _formattedLabelC As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents _formattedLabelD As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents _summaryPanel As System.Windows.Forms.Panel
+    Friend WithEvents _formattedLabelE As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents _changePanel As System.Windows.Forms.Panel
+    Friend WithEvents _formattedLabelF As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents _changeLabel As System.Windows.Forms.Label
+    Friend WithEvents _formattedLabelG As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents _noticeBanner As CapaUtil.zAvisoTpv
+    Friend WithEvents _documentTotal As CapaUtil.zTotalDocumentoTpv
+    Friend WithEvents _messageBar As CapaUtil.TpvMessage
+    Friend WithEvents _keyEnter As CapaUtil.zLaTecla
+    Friend WithEvents _bottomPanel As System.Windows.Forms.Panel
+    Friend WithEvents _blinkingStatusLabel As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents _statusLabel As System.Windows.Forms.Label
+    Friend WithEvents _keyEscape As CapaUtil.zLaTecla
+    Friend WithEvents _printDialog As System.Windows.Forms.PrintDialog
+    Friend WithEvents _secondLogoPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents _blinkingAlertLabel As CapaUtil.TellaNoLabelParpadeo
+    Friend WithEvents _alertLabel As System.Windows.Forms.Label
+    Friend WithEvents _alertPanel As System.Windows.Forms.Panel
+    Friend WithEvents _operatorLabel As System.Windows.Forms.Label
+    Friend WithEvents _formattedOperatorLabel As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents _leftPanel As System.Windows.Forms.Panel
+    Friend WithEvents _rightPanel As System.Windows.Forms.Panel
+    Friend WithEvents _footerPanel As System.Windows.Forms.Panel
+    Friend WithEvents _keyDelete As CapaUtil.zLaTecla
+    Friend WithEvents _shortcutFlowPanel As System.Windows.Forms.FlowLayoutPanel
+    Friend WithEvents _shortcutLabel As System.Windows.Forms.Label
+    Friend WithEvents _versionLabel As Label
+
+    ''' <summary>
+    ''' ReadOnly, so it can only be assigned here or in a constructor. Unlike _waitSplash, this
+    ''' instance stays the same for the whole life of the form.
+    ''' </summary>
+    Private ReadOnly _splashScreen As SplashEspere
+    Private _pluContent As ModTiposTpv.ContenidoPLUs
+    ''' <summary>
+    ''' Boolean fields start as False, so a new form counts as neither loaded nor locked until code
+    ''' sets these flags.
+    ''' </summary>
+    Private _isLoaded, _isLocked, _isRedListActive As Boolean
+
+    ''' <summary>
+    ''' These colours can only be set in a constructor. Any that are never set stay Color.Empty.
+    ''' </summary>
+    Private ReadOnly _colorNormal As Drawing.Color
+    Private ReadOnly _colorAlert As Drawing.Color
+    Private ReadOnly _colorWarning As Drawing.Color
+    Private ReadOnly _colorBlink As Drawing.Color
+
+    Private _isBlinkOn As Boolean
+    Private _isPaymentPending, _isCashMode, _isCardMode, _isDirty As Boolean
+
+    Private _powerResumeWatcher As zClsPowerResume
+    ''' <summary>
+    ''' Reads as False until assigned, the same as the offline state.
+    ''' </summary>
+    Private _isOnline As Boolean
+    Private _isProcessing As Boolean
+    ''' <summary>
+    ''' Single starts at 0, so any size multiplied by it comes out 0 until a scale is assigned.
+    ''' </summary>
+    Private _fontScale As Single
+
+    Private _tableOrderState As ContentPanelForm
+    Private _paymentState As MenuEditorForm
+    Private _receiptState As PackEditorForm
+    ''' <summary>
+    ''' Declared WithEvents so methods in this class can use Handles clauses on the lock form.
+    ''' Assigning a new instance moves those handlers to it, and setting it to Nothing detaches
+    ''' them.
+    ''' </summary>
+    Friend WithEvents _networkLockForm As FormBloqueoPorRed
+    Private _colorRow As DsColoresTpv.ColoresTpvRow
+    Private _selectedOperator As String
+    Private _waitSplash As SplashEspere
+    Private _orderLineFactory As PlanningForm
+    Private _productSearchState As TreatmentEditorForm
+    Private _isRedListOn As Boolean
+    ''' <summary>
+    ''' Integer starts at 0, which is also the first valid index. A zero here therefore does not by
+    ''' itself mean that no line is selected.
+    ''' </summary>
+    Private _selectedLineIndex As Integer
+End Class

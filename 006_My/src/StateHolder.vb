@@ -1,0 +1,5 @@
+Public Class StateHolder
+
+    Private Shared comandaForm As ComandaForm2
+
+End Class

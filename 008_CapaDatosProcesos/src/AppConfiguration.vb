@@ -1,0 +1,234 @@
+Imports CapaUtil
+Imports BrabeRo
+
+''' <summary>
+''' Process-wide settings. Every member is Shared, so all threads see a single copy, and nothing
+''' here locks access to it.
+''' </summary>
+Public Class AppConfiguration
+
+#Region " Declaraciones "
+
+    Private Shared _flag1 As Boolean
+    Private Shared _flag2 As Boolean
+    Private Shared _flag3 As Boolean
+    Private Shared _flag4 As Boolean
+    Private Shared _flag5 As Boolean
+    Private Shared _flag6 As Boolean
+    Private Shared _flag7 As Boolean
+    Private Shared _flag8 As Boolean
+    Private Shared _flag9 As Boolean
+    Private Shared _flag10 As Boolean
+    Private Shared _flag11 As Boolean
+    Private Shared _flag12 As Boolean
+    Private Shared _flag13 As Boolean
+    Private Shared _flag14 As Boolean
+    Private Shared _flag15 As Boolean
+    Private Shared _flag16 As Boolean
+    Private Shared _flag17 As Boolean
+    Private Shared _flag18 As Boolean
+    Private Shared _flag19 As Boolean
+    Private Shared _flag20 As Boolean
+    Private Shared _flag21 As Boolean
+    Private Shared _flag22 As Boolean
+    Private Shared _flag23 As Boolean
+    Private Shared _flag24 As Boolean
+    Private Shared _flag25 As Boolean
+    Private Shared _flag26 As Boolean
+    Private Shared _flag27 As Boolean
+    Private Shared _flag28 As Boolean
+    Private Shared _flag29 As Boolean
+    Private Shared _flag30 As Boolean
+    Private Shared _flag31 As Boolean
+    Private Shared _flag32 As Boolean
+    Private Shared _flag33 As Boolean
+    Private Shared _flag34 As Boolean
+    Private Shared _flag35 As Boolean
+    Private Shared _flag36 As Boolean
+    Private Shared _flag37 As Boolean
+    Private Shared _flag38 As Boolean
+    Private Shared _flag39 As Boolean
+    Private Shared _flag40 As Boolean
+    Private Shared _flag41 As Boolean
+    Private Shared _flag42 As Boolean
+    Private Shared _flag43 As Boolean
+    Private Shared _flag44 As Boolean
+    Private Shared _flag45 As Boolean
+    Private Shared _flag46 As Boolean
+    Private Shared _flag47 As Boolean
+    Private Shared _flag48 As Boolean
+    Private Shared _flag49 As Boolean
+    Private Shared _flag50 As Boolean
+    Private Shared _flag51 As Boolean
+    Private Shared _flag52 As Boolean
+    Private Shared _flag53 As Boolean
+    Private Shared _flag54 As Boolean
+    Public Shared ConfigValue As Integer
+    Public Shared PublicationIntervalSeconds As Integer
+    Public Shared RetryCount As Integer
+    ''' <summary>
+    ''' This is a separate constant from SecondaryTimeoutSeconds, although both are 75. Changing one
+    ''' leaves the other as it is.
+    ''' </summary>
+    Public Const DefaultTimeoutSeconds As Integer = 75
+    Public Const MaxRetries As Integer = 3
+    Public Const MinPasswordLength As Integer = 6
+    Public Const MaxLoginAttempts As Integer = 6
+    Public Const SecondaryTimeoutSeconds As Integer = 75
+    Private Shared _configuration As IOComuConfig
+    Public Shared _dataStore As DataStore
+    Public Const TerminalCodeSuffix As Char = "Y"c
+    Public Const AgentCodeSuffix As Char = "Z"c
+    Public Const SubTerminalCodeSuffix As Char = "T"c
+    Public Shared _ticketService As SubscriptionSync
+    Private Const DemoConfigFileName As String = "CustomerAnFoodDemo.cfg"
+    ''' <summary>
+    ''' Both bounds are seven-digit numbers. From 9000000 to 9999999 there are 1,000,000 values,
+    ''' counting both ends.
+    ''' </summary>
+    Private Const CodeRangeStart As Integer = 9000000
+    Private Const CodeRangeEnd As Integer = 9999999
+    Private Shared _text1 As String
+    Private Shared _text2 As String
+    Private Shared _text3 As String
+    Private Shared _text4 As String
+    Private Shared _text5 As String
+    Private Shared _text6 As String
+    Private Shared _text7 As String
+    Private Shared _text8 As String
+    Private Shared _text9 As String
+    Private Shared _text10 As String
+    Private Shared _number1 As Integer
+    Private Shared _number2 As Integer
+    Private Shared _date1 As DateTime
+    Private Shared _text11 As String
+    Private Shared _number3 As Integer
+    Private Shared _number4 As Integer
+    Private Shared _text12 As String
+    Private Shared _date2 As DateTime
+    Private Shared _date3 As DateTime
+    Private Shared _flag55 As Boolean
+    Private Shared _flag56 As Boolean
+    Private Shared _flag57 As Boolean
+    Private Shared _text13 As String
+    Public Shared OptionFlag1 As Boolean
+    Public Shared OptionFlag2 As Boolean
+    Private Shared _separators As Char()
+
+    ' Esta configuración se usa tanto para el cliente como para el servidor
+    <Serializable()>
+    Public Class IOComuConfig
+        ''' <summary>
+        ''' Because the class is Serializable, these private fields, together with
+        ''' _TipoSincronizacion, are what binary serialization stores. The Es* checks and the
+        ''' publication interval are recomputed from them on each read.
+        ''' </summary>
+        Private mNombreMaquina As String
+        Private mIntervaloRecepcion As Integer
+
+
+        Public ReadOnly Property NombreMaquinaAgenteRemoto As String
+            Get
+                Return mNombreMaquina
+            End Get
+        End Property
+        ''' <summary>
+        ''' The getter and setter are asymmetric. Under AgenteTerminal the getter ignores the stored
+        ''' name and returns the central agent's machine name. The setter still writes
+        ''' mNombreMaquina, which NombreMaquinaAgenteRemoto always returns.
+        ''' </summary>
+        Public Property NombreMaquinaAgenteSincronizacion As String
+            Get
+                If EsSincroAgenteTerminal Then
+                    Return modDatosEntorno.NombreEquipoSincronAgenteCentral
+                Else
+                    Return mNombreMaquina
+                End If
+            End Get
+            Set(ByVal value As String)
+                mNombreMaquina = value
+            End Set
+        End Property
+
+
+        ''' <summary>
+        ''' There is no range check, so 0 or a negative value is stored as given.
+        ''' </summary>
+        Public Property IntervaloRecepcionMinutos() As Integer
+            Get
+                Return mIntervaloRecepcion
+            End Get
+            Set(ByVal value As Integer)
+                mIntervaloRecepcion = value
+            End Set
+        End Property
+
+        ' En la central la publicación y la recepción es más continua
+        Public ReadOnly Property IntervaloPublicacionVentasMinutos As Integer
+            Get
+                ' The central agent always publishes every minute. Other roles reuse the reception
+                ' interval, so a reception interval of 15 gives 15.
+                If EsSincroAgenteCentral Then Return 1
+                Return IntervaloRecepcionMinutos
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' There is no setter; the value comes only from the private field.
+        ''' </summary>
+        Public ReadOnly Property TipoSincronizacion() As SyncConfig.enumTipoSincronizacion
+            Get
+                Return _TipoSincronizacion
+            End Get
+        End Property
+        Private _TipoSincronizacion As SyncConfig.enumTipoSincronizacion
+
+
+        ''' <summary>
+        ''' The four Es* checks compare one field against different members, so at most one is True.
+        ''' All four are False for any other value.
+        ''' </summary>
+        Public ReadOnly Property EsSincroAgenteCentral As Boolean
+            Get
+                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.AgenteCentral
+            End Get
+        End Property
+
+        Public ReadOnly Property EsSincroTerminal As Boolean
+            Get
+                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.Terminal
+            End Get
+        End Property
+
+        Public ReadOnly Property EsSincroAgenteTerminal As Boolean
+            Get
+                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.AgenteTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property EsSincroSubTerminal As Boolean
+            Get
+                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.SubTerminal
+            End Get
+        End Property
+        Public ReadOnly Property ExisteFicheroConfiguracion As Boolean
+            Get
+                ' File.Exists returns False rather than throwing for a Nothing, invalid or
+                ' unreadable path. It checks the disk on every call.
+                Return IO.File.Exists(rutaFichero)
+            End Get
+        End Property
+
+        Private ReadOnly Property rutaFichero As String
+            Get
+                ' This is plain concatenation with no separator inserted. RutaInsBdpCfg must end
+                ' with a backslash, or the file name fuses with the last folder name.
+                Return RutaInsBdpCfg & "AgenteSincro.CFG"
+            End Get
+        End Property
+
+    End Class
+
+#End Region
+
+End Class

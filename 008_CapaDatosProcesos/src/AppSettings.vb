@@ -1,0 +1,109 @@
+#Region "Imports"
+
+Imports CapaDatos
+Imports CapaUtil.zModTiposTPV
+Imports System.Data.SqlClient
+Imports CapaDatos_Gestion
+Imports CapaDatos_Stocks
+
+Imports CapaUtil.zProcesos
+Imports CapaUtil.TellaNoWebServicesClient
+Imports ReportUtilCRXI.ReportUtil
+Imports VellaLio.Taxes.ES
+Imports Newtonsoft.Json
+Imports VellaLio.Taxes.Shared
+Imports Newtonsoft.Json.Serialization
+Imports System.ServiceModel
+Imports CapaDatos_Comunicaciones
+Imports Microsoft.VisualBasic.ApplicationServices
+
+#End Region
+
+
+''' <summary>
+''' Every member is Shared, so each value is one copy for the whole process and a change is seen by
+''' every form.
+''' </summary>
+Public Class AppSettings
+
+#Region "Variables de config.ini"
+    Private Shared _fiscalProvider As FiscalProviderBase
+
+    ''' <summary>
+    ''' Default is bracketed because it is a VB keyword; its explicit 0 makes it the value of any
+    ''' unassigned OperationMode field.
+    ''' </summary>
+    Public Enum OperationMode As Integer
+        [Default] = 0
+        Alternate = 1
+    End Enum
+    Private Shared _operationMode As OperationMode
+
+#End Region
+
+#Region "TellaNoPuestos_tpv"
+
+    Private Shared _stationId As String
+
+    Public Shared _branchCode As String
+
+    Public Shared _isOnline As Boolean
+
+    Public Shared _paymentInfo As ItemKind
+
+    Public Shared _allowDiscounts As Boolean
+
+    Public Shared _allowRefunds As Boolean
+
+    Private Shared _stationFlag As Boolean
+
+
+#End Region
+
+#Region "Tarifas"
+
+    Public Shared _useTaxIncluded As Boolean
+    ''' <summary>
+    ''' Stays Nothing until assigned; invoking it before then throws NullReferenceException.
+    ''' </summary>
+    Public Shared _locateCulture As Func(Of String)
+    Public Shared _printReceipts As Boolean
+
+#End Region
+
+#Region "INSTANCIA ABCNET"
+
+    Public Shared _autoLogout As Boolean
+    Public Shared _terminalId As String
+    Public Shared _showWarnings As Boolean
+    Public Shared _cashDrawerEnabled As Boolean
+    Public Shared _roundTotals As Boolean
+    Public Shared _requireSignature As Boolean
+    Public Shared _sendEmailCopy As Boolean
+    Public Shared _lockScreen As Boolean
+    Public Shared _debugMode As Boolean
+    Public Shared _allowOffline As Boolean
+    Public Shared _serverUrl As String
+    Public Shared _languageCode As String
+    Private Shared _initialized As Boolean
+
+
+#Region "SmartPOS"
+
+    Protected Shared _labelTexts As Dictionary(Of String, String)
+#End Region
+
+#Region "CONTROL TOTALES"
+    ''' <summary>
+    ''' Decimal keys compare by numeric value, so 0.21 and 0.210 land on the same entry.
+    ''' </summary>
+    Protected Shared _taxRates As Dictionary(Of Decimal, Integer)
+    Protected Shared _roundingRules As Dictionary(Of Decimal, Integer)
+#End Region
+#End Region
+
+    Public Shared ReadOnly Property HasCustomerData As Boolean
+
+    Public Shared ReadOnly Property IsReadOnlyMode As Boolean
+
+End Class

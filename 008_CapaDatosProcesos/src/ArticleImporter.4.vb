@@ -1,0 +1,540 @@
+Partial Public Class ArticleImporter
+
+    ''' <summary>
+    ''' Copies every terminal from the FATS terminal table into the new terminal tables. Returns an
+    ''' empty string when both source tables load, or an error message when either is missing.
+    ''' Terminals that cannot be saved are only logged, so an empty result does not mean every
+    ''' terminal was written.
+    ''' </summary>
+    Public Function ImportTerminals(soloSeleccionados As Boolean, codigosPerfil As List(Of String)) As String
+        Dim resultado As String
+        Dim dtTerminales As New DataTable
+        Dim dtParametros As New DataTable
+        Dim dtAuxiliar As New DataTable
+        Dim dr As DataRow, drParam As DataRow
+        Dim Pp As New CapaUtil.DatarowFATS
+        Dim Pg As New CapaUtil.DatarowFATS
+        ' A single validator is reused for all terminals. Nuevo resets it for each source row.
+        Dim terminal As New TerminalMaintenanceValidator(True, True, True, True, False)
+        Dim tar As New PrintSettings
+        Dim rutaImagen As String, prefijoRuta As String
+        Dim tipoPrecio As CapaDatos.DsTerminales.TerminalesTipoPrecioRow
+        Dim ta As New CapaUtil.zTableAdapter
+        Dim dtTurnos As New CapaDatos.DsTurnos.TurnosDataTable
+        Dim turno As CapaDatos.DsTurnos.TurnosRow
+
+        If _progressHandler IsNot Nothing Then _progressHandler.Invoke("Importando Tablas de Terminales...")
+
+        dtTerminales = LoadFatsTable(60, 1, 201)
+        dtParametros = LoadFatsTable(41, 1, 111)
+
+        ' When either source table fails to load, no terminal is written and only the message is
+        ' returned.
+        If dtTerminales Is Nothing Then
+            resultado = "Error cargando información FATS de Terminales"
+        ElseIf dtParametros Is Nothing Then
+            resultado = "Error cargando información FATS de Parametros Generales"
+        Else
+            prefijoRuta = "@\"
+
+            ' Binds the general parameters row. If several rows match, the last one stays bound,
+            ' and its values are used for every terminal.
+            For Each drParam In dtParametros.Select("C1 = 001")
+                Pg.Enlazar(drParam)
+            Next
+
+            ' Shifts are loaded once, before the loop. Each terminal then gets one bar price row
+            ' per shift that exists at this point.
+            ta.Fill(dtTurnos, "Codigo,Descripcion", "Turnos", "", "", False, True, "")
+
+            SettingsSeeder.SeedDefaults()
+
+            'Grabacion de terminales
+            AddLog("--- TERMINALES ---", 1)
+
+            ' Pp is rebound to each terminal row. All Pp field reads below refer to the current
+            ' terminal.
+            For Each dr In dtTerminales.Select
+                Pp.Enlazar(dr)
+
+                ' Locals declared inside a VB loop body keep their value from one iteration to the
+                ' next. That is why contador and linea are set back to zero before each use
+                ' instead of relying on this declaration.
+                Dim contador As Integer, linea As Integer, columna As Integer
+                Dim impAux As CapaDatos.DsTerminales.Terminales_Impresoras_AuxiliaresRow
+                Dim empleado As CapaDatos.DsTerminales.TerminalesEmpleadosRow
+
+                If _progressHandler IsNot Nothing Then _progressHandler.Invoke("Importando Terminal " & Pp.CampoCodigo(1, 0) & "...")
+
+                terminal.Nuevo(Pp.CampoCodigo(1, 0))
+
+                terminal.MainRow.Descripcion = Pp.CampoString(2, 0)
+                terminal.MainRow.Codigo_Local = Pp.CampoCodigo(137, 0)
+                terminal.MainRow.Almacen_Salida = Pp.CampoCodigo(138, 0)
+                terminal.MainRow.Impresora_Comprobante_Tic_Aparc = Pp.CampoCodigo(83, 0)
+                terminal.MainRow.Forma_Pago1 = Pp.CampoCodigo(90, 0)
+                terminal.MainRow.Forma_Pago2 = Pp.CampoCodigo(91, 0)
+                terminal.MainRow.Forma_Pago3 = Pp.CampoCodigo(92, 0)
+                terminal.MainRow.Forma_Pago4 = Pp.CampoCodigo(93, 0)
+                terminal.MainRow.Forma_Pago5 = Pp.CampoCodigo(94, 0)
+                terminal.MainRow.Forma_Pago6 = Pp.CampoCodigo(95, 0)
+                terminal.MainRow.Forma_Pago7 = Pp.CampoCodigo(96, 0)
+                terminal.MainRow.Forma_Pago8 = Pp.CampoCodigo(97, 0)
+                terminal.MainRow.Forma_Pago9 = Pp.CampoCodigo(98, 0)
+                terminal.MainRow.Forma_Pago10 = Pp.CampoCodigo(99, 0)
+                terminal.MainRow.Impresora_Cajon = Pp.CampoCodigo(86, 0)
+                terminal.MainRow.Impresora_Informes = Pp.CampoCodigo(87, 0)
+                terminal.MainRow.Impresora_Display = Pp.CampoCodigo(88, 0)
+                terminal.MainRow.Descuento = Pp.CampoDecimal(123, 0)
+                terminal.MainRow.Tipo_Precio_Personal = Pp.CampoDecimal(125, 0)
+                terminal.MainRow.Camarero_Defecto = Pp.CampoCodigo(151, 0)
+                terminal.MainRow.Salon_Defecto = Pp.CampoCodigo(153, 0)
+                terminal.MainRow.Salon_Utilizable1 = 0
+                terminal.MainRow.Salon_Utilizable2 = 0
+                terminal.MainRow.Salon_Utilizable3 = 0
+                terminal.MainRow.Salon_Utilizable4 = 0
+                terminal.MainRow.Salon_Utilizable5 = 0
+                terminal.MainRow.Trabajar_ConTodosLosSalones = True
+                terminal.MainRow.MaxiPantalla_Defecto = 0
+                terminal.MainRow.Desactivar_Combinado_Auto = Pp.CampoLogico(12)
+                terminal.MainRow.NoDesactivar_Combinado_AL_Cerrar_Ticket = False
+                terminal.MainRow.Visualizar_Camarero_Comanda = False
+                terminal.MainRow.Visualizar_Nivel_Comandas = False
+                terminal.MainRow.CamarerosTerminal_CamarerosGeneral = 2
+                terminal.MainRow.TipoOrdenacion_Empleados = 1
+
+                ' When flag 121 is off, the source value is shifted up by one, so 0 becomes 2 and
+                ' 1 becomes 3. Value 1 is kept for when flag 121 is on.
+                If Pp.CampoLogico(121) Then
+                    terminal.MainRow.Sistema_Acsesos = 1
+                Else
+                    terminal.MainRow.Sistema_Acsesos = Pp.CampoDecimal(145, 0) + 1
+                End If
+
+                ' The mapping is inverted on purpose: flag on gives 2 and flag off gives 1.
+                If Pp.CampoLogico(116) Then
+                    terminal.MainRow.Pago_Directo = 2
+                Else
+                    terminal.MainRow.Pago_Directo = 1
+                End If
+
+                ' The terminal code is padded to three digits before the lookup, so 7 becomes
+                ' "007". The entries in codigosPerfil must use that same format to match.
+                If codigosPerfil.Contains(terminal.MainRow.Codigo.ToString("000")) Then
+                    terminal.MainRow.Perfil_Plus = terminal.MainRow.Codigo
+                Else
+                    terminal.MainRow.Perfil_Plus = 0
+                End If
+
+                terminal.MainRow.Imp_Aviso_Caja1 = 0
+                terminal.MainRow.Imp_Aviso_Caja2 = 0
+                terminal.MainRow.Imp_Aviso_Caja3 = 0
+                terminal.MainRow.Pedir_Comensales = Pp.CampoLogico(120)
+                terminal.MainRow.Obligatorio_EntrarComensales = False
+
+                ' The source codes swap meaning: 1 becomes 2 and 2 becomes 1. Any other value,
+                ' including 0, also becomes 2.
+                Select Case Pp.CampoDecimal(165, 0)
+                    Case 1
+                        terminal.MainRow.Cantidad_Sola = 2
+                    Case 2
+                        terminal.MainRow.Cantidad_Sola = 1
+                    Case Else
+                        terminal.MainRow.Cantidad_Sola = 2
+                End Select
+
+                terminal.MainRow.Imprimir_Comprobante_Aparcar = Pp.CampoLogico(148)
+                terminal.MainRow.Aparca_Tic_Empleado = False
+                terminal.MainRow.Coment_Tic_Aparcados = False
+                terminal.MainRow.Activar_Menus_Auto = False
+                terminal.MainRow.Activar_FastFood_Auto = False
+                terminal.MainRow.Enviar_Recaudacion_Cierre_Dia = 0
+                terminal.MainRow.Enviar_Recaudacion_PorEmail_AlCierre = 0
+                terminal.MainRow.Exportar_Datos_Cierre_Dia = False
+                ' These values come from the general parameters row, so every terminal gets the
+                ' same text and repetition limit.
+                terminal.MainRow.Comentario_Repeticiones_TicFac = Pg.CampoString(55, 0)
+                terminal.MainRow.Numero_Max_Repeticiones_TicFac = Pg.CampoDecimal(24, 0)
+                terminal.MainRow.Numero_Max_Repeticiones_Justificantes = 3
+                terminal.MainRow.Texto_Emision_Comprobante = Pg.CampoString(56, 0)
+                terminal.MainRow.Texto_Display_Linea_Inicial1 = ""
+                terminal.MainRow.Texto_Display_Linea_Inicial2 = ""
+                terminal.MainRow.Texto_Display_Cortesia_Linea1 = ""
+                terminal.MainRow.Texto_Display_Cortesia_Linea2 = ""
+                terminal.MainRow.Texto_Display_Linea_Final1 = ""
+                terminal.MainRow.Texto_Display_Linea_Final2 = ""
+                terminal.MainRow.Tiempo_Display_Mensaje_Cortesia = SqlHelper.FechaMinima()
+                terminal.MainRow.Activar_Fondo_Espera = Pp.CampoLogico(24)
+                terminal.MainRow.Fondo_Espera_Salon_Imagen = Pp.CampoDecimal(21, 0)
+                terminal.MainRow.Fondo_Espera_Tiempo_Activacion = Pp.CampoMMSS(22)
+
+                ' Any exception while reading the image name leaves the path empty instead of
+                ' stopping the terminal. A non-empty name gets the "@\" prefix, for example
+                ' "fondo.jpg" becomes "@\fondo.jpg".
+                Try
+                    rutaImagen = MyInstances.Runtime2.FileSystem.GetName(Pp.CampoString(20, 0))
+                    If rutaImagen <> "" Then
+                        rutaImagen = prefijoRuta & rutaImagen
+                    End If
+                Catch ex As Exception
+                    rutaImagen = ""
+                End Try
+
+                terminal.MainRow.Fondo_Espera_Ruta_Imagen = rutaImagen
+                terminal.MainRow.Tiempo_Bloqueo_Automatico = SqlHelper.FechaMinima()
+                terminal.MainRow.Password_Bloqueo = "0000"
+                terminal.MainRow.Activar_Segunda_Pantalla = False
+                terminal.MainRow.Codigo_Segunda_Pantalla = 0
+                terminal.MainRow.Imprimir_Ticket = Pp.CampoLogico(113)
+                terminal.MainRow.Impresora_Auxiliar = Pp.CampoLogico(114)
+                terminal.MainRow.Impresion_Cocina_En_Todas_Las_Impresoras = Pp.CampoLogico(140)
+                terminal.MainRow.Destacar_Articulos_En_Cocina = Pp.CampoLogico(141)
+                terminal.MainRow.Recuperar_Empleado_Ultima_Linea = Pp.CampoLogico(27)
+                terminal.MainRow.Control_Empleados = False
+                terminal.MainRow.Entrada_Deposito = Pp.CampoLogico(11)
+                terminal.MainRow.Empleado_Grafico = False
+                terminal.MainRow.No_Cerrar_Turno_Si_Mesa_Con_Saldo = Pp.CampoLogico(146)
+                terminal.MainRow.Informes_Nombre_Empresa = ""
+                terminal.MainRow.Informes_Direccion = ""
+                terminal.MainRow.Informes_Poblacion = ""
+                terminal.MainRow.Informes_Nif = ""
+                terminal.MainRow.Actualizar_Almacen_En_Cierre = Pg.CampoLogico(36)
+                terminal.MainRow.Apagar_Ordenador = Pg.CampoDecimal(75, 0)
+                terminal.MainRow.Enviar_Datos_Por_Red_AlCierre = False
+                terminal.MainRow.Enviar_Datos_Comunicaciones_Cierre = False
+                terminal.MainRow.Informes_Codigo_Desc = Pp.CampoDecimal(119, 0)
+                terminal.MainRow.Hora_Informes = Pp.CampoLogico(26)
+                terminal.MainRow.Numeracion_Informes = 0
+                terminal.MainRow.Tipo_Precio_Entradas = Pp.CampoDecimal(14, 0)
+                terminal.MainRow.Tipo_Agrupacion = 1
+                terminal.MainRow.Tipo_Precio_SDO = 1
+                terminal.MainRow.Forma_Pago_Directo_Tarjeta = 0
+
+                'Precios de barra por turno
+                contador = 0
+                If _progressHandler IsNot Nothing Then _progressHandler.Invoke("Importando precios de barra para el Terminal " & Pp.CampoCodigo(1, 0) & "...")
+
+                ' Every shift gets the same price type, taken from field 124 of the terminal.
+                For Each turno In dtTurnos.Select
+                    tipoPrecio = CType(terminal.Lin(1).NewRow, CapaDatos.DsTerminales.TerminalesTipoPrecioRow)
+
+                    tipoPrecio.Codigo = Pp.CampoCodigo(1, 0)
+                    contador += 1
+                    tipoPrecio.Turno = turno.Codigo
+
+                    ' Only price types 1 to 5 are accepted. Anything else falls back to 1, so 0 or
+                    ' 7 become 1 while 3 stays 3.
+                    If Pp.CampoDecimal(124, 0) < 1 OrElse Pp.CampoDecimal(124, 0) > 5 Then
+                        tipoPrecio.Tipo_Precio = 1
+                    Else
+                        tipoPrecio.Tipo_Precio = Pp.CampoDecimal(124, 0)
+                    End If
+                    tipoPrecio.Hora_Feliz = False
+
+                    ' A price row with errors is logged and skipped, so that shift has no bar
+                    ' price for this terminal.
+                    If (CType(tipoPrecio, DataRow)).HasErrors Then
+                        AddLog("Error Precios por Turno", 2)
+                    Else
+                        terminal.Lin(1).Rows.Add(tipoPrecio)
+                    End If
+                Next
+
+                terminal.MainRow.Codigo_Comunicaciones = 0
+                terminal.MainRow.Codigo_TerminalComunicaciones = 0
+                terminal.MainRow.Direccion_Mail_Propio = ""
+                terminal.MainRow.Diseno_Comprobante_Tic_Aparc = "TIBMAT040.DIS"
+                terminal.MainRow.Mejor_Precio_Cliente = False
+                terminal.MainRow.No_Permitir_Cambio_Empleado_Por_Operacion = False
+                terminal.MainRow.No_Cerrar_Turno_Si_Tickets_Aparcados = False
+                terminal.MainRow.Activar_HoraFeliz = False
+                terminal.MainRow.Activar_Diseno_Barra = False
+                terminal.MainRow.Diseno_Barra = ""
+                terminal.MainRow.Utilizar_Conf_ImpAux_DeBarra_Para_SalonesHandy = False
+                terminal.MainRow.Utilizar_Conf_ImpAux_DeSalones_Para_Handys = True
+                terminal.MainRow.AlRecuperar_TicAparcado = 1
+                terminal.MainRow.Referencia_TicAparcado = 0
+                terminal.MainRow.Codigo_Plantilla_Red = 0
+                terminal.MainRow.Codigo_Plantilla_Com = 0
+                terminal.MainRow.No_Enviar_Roturas_Generar_Fichero = False
+                terminal.MainRow.Con_Suplementos = False
+                terminal.MainRow.Con_Dto_Linea = True
+                terminal.MainRow.Peticion_Cambio = 0
+                terminal.MainRow.Depar_Defecto_Suplementos = 0
+                terminal.MainRow.Tipo_Precio_Regalo = 0
+                terminal.MainRow.OmitirPrecio_ActivarDosxUno = False
+                terminal.MainRow.Peticion_Cambio_Mesas = 0
+                terminal.MainRow.Pedir_Motivo_Abonos = False
+                terminal.MainRow.Pedir_Motivo_Anulaciones = False
+                terminal.MainRow.Pedir_Motivo_Invitaciones = False
+                terminal.MainRow.Empleados_Solo_Con_Dispositivo = False
+                terminal.MainRow.Numeracion_Vales = 0
+                terminal.MainRow.Diseno_Vales = ""
+                terminal.MainRow.Serie_Albaranes = ""
+                terminal.MainRow.Ticket_Regalo_Tda = False
+                terminal.MainRow.ServidorSQLCAT = ""
+                terminal.MainRow.ServidorSQLTAC = ""
+                terminal.MainRow.UsuarioCAT = ""
+                terminal.MainRow.UsuarioTAC = ""
+                terminal.MainRow.PasswordTAC = ""
+                terminal.MainRow.PasswordCAT = ""
+                terminal.MainRow.OpcionesAvanTAC = False
+                terminal.MainRow.OpcionesAvanCAT = False
+                terminal.MainRow.InstanciaSQLCAT = ""
+                terminal.MainRow.InstanciaSQLTAC = ""
+                terminal.MainRow.VisualizacionDisplayPeso = False
+                terminal.MainRow.Modo_Balanza = 0
+                terminal.MainRow.Mantener_PrecioManual_Barra = True
+                terminal.MainRow.Mantener_PrecioManual_Salon = False
+                terminal.MainRow.Disenyo_Entradas = "ENTDRV080.DIS"
+                terminal.MainRow.Disenyo_Consumicion = "ENTDRV080.DIS"
+                terminal.MainRow.Entradas_Para_Todos_Terminales = False
+                ' The start and end times of each weekday are both set to the current date at
+                ' import time.
+                terminal.MainRow.Lunes_HoraInicial = Date.Today
+                terminal.MainRow.Lunes_horaFinal = Date.Today
+                terminal.MainRow.Martes_HoraInicial = Date.Today
+                terminal.MainRow.Martes_HoraFinal = Date.Today
+                terminal.MainRow.Miercoles_HoraInicial = Date.Today
+                terminal.MainRow.Miercoles_HoraFinal = Date.Today
+                terminal.MainRow.Jueves_HoraInicial = Date.Today
+                terminal.MainRow.Jueves_HoraFinal = Date.Today
+                terminal.MainRow.Viernes_HoraInicial = Date.Today
+                terminal.MainRow.Viernes_HoraFinal = Date.Today
+                terminal.MainRow.Sabado_HoraInicial = Date.Today
+                terminal.MainRow.Sabado_HoraFinal = Date.Today
+                terminal.MainRow.Domingo_HoraInicial = Date.Today
+                terminal.MainRow.Domingo_HoraFinal = Date.Today
+                terminal.MainRow.Texto_Consumicion = ""
+                terminal.MainRow.Diseno_Guardarropa = "GRPMAT080.DIS"
+                terminal.MainRow.Tipo_Impresion_Informes = 1
+                terminal.MainRow.Opcion_PuestaACero_Perchas = 1
+                terminal.MainRow.Opcion_PuestaACero_Consumiciones = 1
+                terminal.MainRow.Enviar_Recaudacion_PorEmail_AlCierre = 0
+                terminal.MainRow.Codigo_Config_Email = 0
+                terminal.MainRow.Email_Destinatario = ""
+                terminal.MainRow.Repartidor_PorDefecto = 0
+                terminal.MainRow.Diseno_Bonos = "BONDRV080.DIS"
+                terminal.MainRow.Peticion_FPEnTicketsSDO = False
+                terminal.MainRow.DevoluIVA = False
+                terminal.MainRow.Impresora_Pedidos_Almacen = 0
+                terminal.MainRow.Forzar_Cliente_Empleado = False
+                terminal.MainRow.AvisarSiClienteConTicketsPendientes = False
+                terminal.MainRow.Impresora_DocumentosGestion = 0
+                terminal.MainRow.BorrarDisplayDespuesDeTicket = False
+                terminal.MainRow.Opcion_AnularApuntesCaja = 1
+                terminal.MainRow.Vending_HoraCierreAutomatico = SqlHelper.FechaMinima()
+                terminal.MainRow.Vending_TipoCierre = 0
+                terminal.MainRow.Esperar_Avisos_Jalsavelnda = False
+                terminal.MainRow.Diseno_Avisos_Cocina = ""
+                terminal.MainRow.Enviar_Datos_Comunicaciones_Cierre_Turno = False
+                terminal.MainRow.Enviar_Datos_Red_Cierre_Turno = False
+                terminal.MainRow.Multiseleccion_Lineas = True
+                terminal.MainRow.ImpAux_Imprimir_Aviso_Traspaso = False
+                terminal.MainRow.ImpAux_Diseno_Aviso_Traspaso = ""
+                terminal.MainRow.ImpAux_Imprimir_BaseFF = False
+                terminal.MainRow.Perfil_ColoresTPV = 0
+                terminal.MainRow.VisualizarOpcion_EnviosEmail = False
+                terminal.MainRow.Pedir_Motivo_AnulacionesComprobante = False
+                terminal.MainRow.Pedir_Motivo_AnulacionesCocina = False
+                terminal.MainRow.TipoOrdenacion_ImpAux = 0
+                terminal.MainRow.Pedir_Cod_Informativo = False
+                terminal.MainRow.Asignar_CPCli_A_CodInformativo = False
+                terminal.MainRow.ConCliente_PermitirFacSim = True
+                terminal.MainRow.ConCliente_PermitirFacAlbaran = False
+                terminal.MainRow.ConCliente_PermitirAlbaran = False
+                terminal.MainRow.NumDias_AbrirCaja = 0
+                terminal.MainRow.BloquearAperturaSiDiasSuperiores = False
+                terminal.MainRow.MonitorDeEntrega_Activo = False
+                terminal.MainRow.Direccion_MonitorDeEntrega = ""
+                terminal.MainRow.ImpAux_TipoRecepcionAvisosMonitor = 0
+                terminal.MainRow.AvisoBarra_MonitorDeEntrega = 1
+                terminal.MainRow.AvisoMesas_MonitorDeEntrega = 1
+                terminal.MainRow.FormaPago_ParaErrores = 1
+                terminal.MainRow.DesactivarPagoDirectoConsumoPersonal = False
+                terminal.MainRow.No_Cerrar_Turno_Si_Tickets_SDO_Pendientes = False
+                terminal.MainRow.No_Cerrar_Dias_Si_Tickets_Aparcados = False
+                terminal.MainRow.No_Cerrar_Dia_Si_Mesa_Con_Saldo = False
+                terminal.MainRow.No_Cerrar_Dia_Si_Tickets_SDO_Pendientes = False
+                terminal.MainRow.VisualizarEtiquetaComprobanteEnTpv = False
+                terminal.MainRow.ImpAux_PresupuestosTpv = 0
+                terminal.MainRow.Diseno_PresupuestosTpv = ""
+
+                'Impresoras auxiliares
+                linea = 0
+                For columna = 177 To 185
+                    If Pp.CampoCodigo(columna, 0) <> 0 Then
+                        linea += 1
+                        impAux = CType(terminal.Lin(3).NewRow, CapaDatos.DsTerminales.Terminales_Impresoras_AuxiliaresRow)
+
+                        impAux.Codigo = Pp.CampoCodigo(1, 0)
+                        impAux.Salon = 0
+                        impAux.Tipo = 0
+                        impAux.Linea = linea
+                        impAux.Descripcion = "IMPRESORA AUX" & linea
+
+                        ' Slot value 50 is stored as a kitchen monitor rather than a printer: no
+                        ' printer code, no design, and the path is read nine columns further on.
+                        ' For example, slot 180 takes its path from column 189.
+                        If Pp.CampoCodigo(columna, 0) = 50 Then
+                            impAux.Codigo_Impresora = 0
+                            impAux.Diseno = ""
+                            impAux.Ruta_Monitor_Cocina = Pp.CampoString(columna + 9, 0)
+                        Else
+                            impAux.Codigo_Impresora = Pp.CampoCodigo(columna, 0)
+                            impAux.Diseno = "COCMAT040.DIS"
+                            impAux.Ruta_Monitor_Cocina = ""
+                        End If
+
+                        ' A row with errors is logged and left out, but the terminal itself is
+                        ' still saved.
+                        If (CType(impAux, DataRow)).HasErrors Then
+                            AddLog("Error Impresoras Auxiliares", 2)
+                        Else
+                            terminal.Lin(3).Rows.Add(impAux)
+                        End If
+                    Else
+                        ' An empty slot still gets a placeholder row with printer 0. This keeps
+                        ' line numbers contiguous and matched to their slot position.
+                        linea += 1
+                        impAux = CType(terminal.Lin(3).NewRow, CapaDatos.DsTerminales.Terminales_Impresoras_AuxiliaresRow)
+
+                        impAux.Codigo = Pp.CampoCodigo(1, 0)
+                        impAux.Salon = 0
+                        impAux.Tipo = 0
+                        impAux.Linea = linea
+                        impAux.Descripcion = "IMPRESORA AUX" & linea
+                        impAux.Codigo_Impresora = 0
+                        impAux.Diseno = ""
+                        impAux.Ruta_Monitor_Cocina = ""
+
+                        If (CType(impAux, DataRow)).HasErrors Then
+                            AddLog("Error Impresoras Auxiliares", 2)
+                        Else
+                            terminal.Lin(3).Rows.Add(impAux)
+                        End If
+                    End If
+                Next
+
+                'Empleados por terminal
+                empleado = CType(terminal.Lin(4).NewRow, CapaDatos.DsTerminales.TerminalesEmpleadosRow)
+                empleado.Codigo = Pp.CampoCodigo(1, 0)
+                empleado.Linea = 1
+                empleado.Empleado = 1
+
+                ' If the employee row has errors, the terminal is saved with no employee lines.
+                If (CType(empleado, DataRow)).HasErrors Then
+                    AddLog("Error Empleados por terminal", 2)
+                Else
+                    terminal.Lin(4).Rows.Add(empleado)
+                End If
+
+                ' Grabar returns False while any column of the main row is in error. Each known
+                ' reference column is replaced and the save is tried again. The loop ends only
+                ' when Grabar succeeds or a column outside this list is hit.
+                Do While Not terminal.Grabar(False, True, True, True)
+                    Dim qw As DataColumn, e As String
+                    e = "Terminal " & Pp.CampoCodigo(1, 0)
+
+                    For Each qw In CType(terminal.MainRow, DataRow).GetColumnsInError
+
+                        Select Case qw.ColumnName
+                            Case "Almacen_Salida"
+                                ' The warehouse, local and salon references fall back to generic
+                                ' code 99 instead of being cleared.
+                                terminal.MainRow.Almacen_Salida = 99
+                                AddLog(e & " Código de Almacen: " & Pp.CampoCodigo(138, 0) & " inexistente. Se configurará código genérico 99", 1)
+
+                            Case "Codigo_Local"
+                                terminal.MainRow.Codigo_Local = 99
+                                AddLog(e & " Código de local: " & Pp.CampoCodigo(137, 0) & " inexistente, se configurará código de local genérico 99", 1)
+
+                            Case "Salon_Defecto"
+                                terminal.MainRow.Salon_Defecto = 99
+                                AddLog(e & " Código de Salon: " & Pp.CampoCodigo(9, 0) & " inexistente, se configurará código genérico 99", 1)
+
+                            ' Only the first payment method is replaced with generic code 99.
+                            ' Methods 2 to 10 are cleared to 0, so a terminal always keeps at
+                            ' least one payment method.
+                            Case "Forma_Pago1"
+                                terminal.MainRow.Forma_Pago1 = 99
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(90, 0) & " inexistente. Se configurará código genérico 99", 1)
+
+                            Case "Forma_Pago2"
+                                terminal.MainRow.Forma_Pago2 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(91, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Forma_Pago3"
+                                terminal.MainRow.Forma_Pago3 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(92, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Forma_Pago4"
+                                terminal.MainRow.Forma_Pago4 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(93, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Forma_Pago5"
+                                terminal.MainRow.Forma_Pago5 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(94, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Forma_Pago6"
+                                terminal.MainRow.Forma_Pago6 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(95, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Forma_Pago7"
+                                terminal.MainRow.Forma_Pago7 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(96, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Forma_Pago8"
+                                terminal.MainRow.Forma_Pago8 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(97, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Forma_Pago9"
+                                terminal.MainRow.Forma_Pago9 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(98, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Forma_Pago10"
+                                terminal.MainRow.Forma_Pago10 = 0
+                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(99, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Impresora_Comprobante_Tic_Aparc"
+                                terminal.MainRow.Impresora_Comprobante_Tic_Aparc = 0
+                                AddLog(e & " Impresora " & Pp.CampoCodigo(83, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Impresora_Cajon"
+                                terminal.MainRow.Impresora_Cajon = 0
+                                AddLog(e & " Impresora " & Pp.CampoCodigo(86, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Impresora_Informes"
+                                terminal.MainRow.Impresora_Informes = 0
+                                AddLog(e & " Impresora " & Pp.CampoCodigo(87, 0) & " inexistente. Se omitirá", 1)
+
+                            Case "Impresora_Display"
+                                terminal.MainRow.Impresora_Display = 0
+                                AddLog(e & " Impresora " & Pp.CampoCodigo(88, 0) & " inexistente. Se omitirá", 1)
+
+                            ' Any column without a known replacement is written to both log
+                            ' levels, 2 and 1, together with the validator's exception text.
+                            Case Else
+                                Dim texto = String.Format("Tabla {0} código {1} no generado. Error en columna {2}: {3}", qw.Table.TableName, Pp.CampoCodigo(1, 0), qw.ColumnName, terminal.CadenaExcepcion)
+                                AddLog(texto, 2)
+                                AddLog(texto, 1)
+
+                                ' Exit Do leaves both the column loop and the retry loop. This
+                                ' terminal is then not saved, and the import goes on with the next
+                                ' terminal.
+                                Exit Do
+                        End Select
+                    Next
+                Loop
+
+            Next
+
+            ' Reached even when terminals were skipped. Per-terminal problems show up only in the
+            ' log.
+            resultado = ""
+        End If
+
+        Return resultado
+    End Function
+
+End Class

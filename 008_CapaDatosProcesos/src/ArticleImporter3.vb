@@ -1,0 +1,558 @@
+Imports CapaUtil
+Imports Traducs
+
+Partial Public Class ArticleImporter3
+
+    '------------------------------------------------------------------------------------------
+    Public Event Progress As ProgressHandler
+    '------------------------------------------------------------------------------------------
+    Dim _fatsBase As CapaUtil.clsFatsBase
+    Private WithEvents SqlTools As CapaUtil.zClsHerramientasSQL
+    Dim Fecha_Operacion As Date
+    Dim Numero_Operacion As String
+    Dim oListaDesgloseIvas As List(Of Decimal)
+    Dim ClsEncripta_PassWord_Factory As CapaUtil.zClsEncriptacion
+    Dim Impuestos_Incluidos_En_Precios As String
+    Dim _progressCallback As ProgressHandler
+    '---------------------------------------------------------------------------------------------------
+    '---------------------------------------------------------------------------------------------------
+    '---------------------------------------------------------------------------------------------------
+    Public Function ImportEmployees() As String
+
+        ' Imports every row of the employee table and returns "" on success or an error text that
+        ' ends the whole import. A rejected row is logged and skipped. It is not a reason to stop.
+        Dim oDtHaRmCab As New DataTable  ' Empleados
+        Dim oDtHaRmPerfilesGastro As New DataTable  ' Perfiles gastronomicos
+        Dim oDrRowHaRmCab As DataRow
+        Dim oDrPG As DataRow
+        Dim oDcFields As New DatarowFATS
+
+        ' One editor and one option set are reused for every row. Nuevo starts each employee, and
+        ' every field the target needs is assigned again below.
+        Dim ocCamarero As New EmployeeMaintenance(False, False)
+
+        Dim Campo_Ruta_Imagenes_Partial As String
+        Dim Imagen_Partial_Temp As String
+        Dim default_Perfiles As Boolean = False
+        Dim aCodigosEmpleados As New List(Of Long)
+        Dim ocPerfilEmpleado As New SyncOptionsC
+
+        _progressCallback?.Invoke(Traducs.Traducs.Traduc(8269))
+
+        oDtHaRmCab = airv(70, 1, 51)
+        oDtHaRmPerfilesGastro = airv(201, 1, 16)
+
+        ' A missing employee table stops the import. A missing profile table only sends every
+        ' employee to the generic type 99.
+        If oDtHaRmCab Is Nothing Then
+            ImportEmployees = Traducs.Traducs.Traduc(8270)
+            Exit Function
+        End If
+
+        '==================================================================================================================================================================================================
+        '  EMPLEADOS Y PERFILES DE EMPLEADOS
+        '      PERFILES DE EMPLEADOS  PK: C1, tipo de empleado en C16
+        '==================================================================================================================================================================================================
+
+        If oDtHaRmPerfilesGastro Is Nothing Then
+            aitr("Error al leer Tabla de Empleados, se asignará tipo genérico (código 99) a todos los empleados ", 1)
+            default_Perfiles = True
+        End If
+
+        ' Source image paths are reduced to their file name and put under this folder prefix.
+        Campo_Ruta_Imagenes_Partial = "@\Plus\"
+        aitr("--- EMPLEADOS ---", 1)
+
+        ' Rows for which aitp returns True are skipped without a log entry.
+        For Each oDrRowHaRmCab In oDtHaRmCab.Select
+            oDcFields.Enlazar(oDrRowHaRmCab)
+            '
+            _progressCallback?.Invoke("Importando Camarero " & oDcFields.CampoCodigo(1) & "...")
+            '
+            If Not aitp(aCodigosEmpleados, oDcFields.CampoCodigo(1)) Then
+                '
+                ocCamarero.Nuevo(oDcFields.CampoCodigo(1))
+                '
+                ocCamarero.ahwa.Nombre = oDcFields.CampoString(3)
+                ocCamarero.ahwa.Direccion = oDcFields.CampoString(6)
+                ocCamarero.ahwa.Poblacion = oDcFields.CampoString(7)
+                ocCamarero.ahwa.Nif = oDcFields.CampoString(8)
+                ocCamarero.ahwa.Tel_Fijo = oDcFields.CampoString(9)
+                ocCamarero.ahwa.Tipo_Comision = oDcFields.CampoDecimal(4)
+
+                If default_Perfiles Then
+                    ocCamarero.ahwa.Tipo_Empleado = 99
+                Else
+                    ' Type 99 is set before the lookup so an employee whose profile is not found
+                    ' keeps the generic type.
+                    ocCamarero.ahwa.Tipo_Empleado = 99
+                    ' If several profile rows share the same C1, the last match's C16 wins.
+                    For Each oDrPG In oDtHaRmPerfilesGastro.Select(String.Concat("C1='", oDcFields.CampoString(13), "'"))
+                        ocCamarero.ahwa.Tipo_Empleado = CDec(oDrPG("C16"))
+                    Next
+
+                End If
+
+                ocCamarero.ahwa.PassWord = oDcFields.CampoString(11)
+                ocCamarero.ahwa.Activar_PassWord = oDcFields.CampoLogico(12)
+                ' Both password switches take the same source flag, so they always agree after
+                ' import.
+                ocCamarero.ahwa.Activar_passWord_Presencia = oDcFields.CampoLogico(12)
+                ocCamarero.ahwa.Con_Presencia = oDcFields.CampoLogico(14)
+                ocCamarero.ahwa.Zurdo = oDcFields.CampoLogico(15)
+                ocCamarero.ahwa.Codigo_Pulsera = oDcFields.CampoString(16)
+
+                Try
+
+                    ' Only the file name of the source path is kept. Any exception while reading
+                    ' it leaves the employee without an image.
+                    Imagen_Partial_Temp = My.Computer.FileSystem.GetName(oDcFields.CampoString(17))
+
+                    ' The prefix is added only to a non-empty name, so an employee with no image
+                    ' keeps "" rather than the bare folder.
+                    If Imagen_Partial_Temp <> "" Then
+                        Imagen_Partial_Temp = String.Concat(Campo_Ruta_Imagenes_Partial, Imagen_Partial_Temp)
+                    End If
+                Catch ex As Exception
+                    Imagen_Partial_Temp = ""
+                End Try
+
+                ocCamarero.ahwa.Ruta_Grafico = Imagen_Partial_Temp
+                '
+                ocCamarero.ahwa.Nombre_Abrev1 = oDcFields.CampoString(18)
+                ocCamarero.ahwa.Nombre_Abrev2 = oDcFields.CampoString(19)
+                '
+                ocCamarero.ahwa.Opc_AnularLinea = oDcFields.CampoLogico(21)
+                ocCamarero.ahwa.Opc_DtoLinea = oDcFields.CampoLogico(22)
+                ocCamarero.ahwa.Opc_Cobros = oDcFields.CampoLogico(23)
+                ocCamarero.ahwa.Opc_OtrasOpciones = oDcFields.CampoLogico(24)
+                ocCamarero.ahwa.Opc_TicketsFactura = oDcFields.CampoLogico(25)
+                ocCamarero.ahwa.Opc_TraspasoMesas = oDcFields.CampoLogico(26)
+                ocCamarero.ahwa.Opc_BorrarTicket = oDcFields.CampoLogico(27)
+                ocCamarero.ahwa.Opc_Invitacion = oDcFields.CampoLogico(28)
+                ocCamarero.ahwa.Opc_Dto = oDcFields.CampoLogico(29)
+                ocCamarero.ahwa.Opc_Propina = oDcFields.CampoLogico(30)
+                ocCamarero.ahwa.Opc_Cajon = oDcFields.CampoLogico(31)
+                ocCamarero.ahwa.Opc_TransferenciaPago = oDcFields.CampoLogico(32)
+                ocCamarero.ahwa.Opc_RepetirTicket = oDcFields.CampoLogico(33)
+                ocCamarero.ahwa.Opc_Caja = oDcFields.CampoLogico(34)
+                ocCamarero.ahwa.Opc_Personal = oDcFields.CampoLogico(35)
+                ocCamarero.ahwa.Opc_AbonoTicket = oDcFields.CampoLogico(36)
+                ocCamarero.ahwa.Opc_Utilidades = oDcFields.CampoLogico(37)
+                ocCamarero.ahwa.Opc_Precio = oDcFields.CampoLogico(38)
+                ocCamarero.ahwa.Opc_Comprobante = oDcFields.CampoLogico(39)
+                ocCamarero.ahwa.Opc_DividirFactura = oDcFields.CampoLogico(40)
+                ocCamarero.ahwa.Opc_Regalo = oDcFields.CampoLogico(42)
+                ocCamarero.ahwa.Opc_SepararFacturas = oDcFields.CampoLogico(43)
+                '
+                Select Case oDcFields.CampoDecimal(20)
+                    Case 1
+                        ocCamarero.ahwa.Supervisor = True
+                    Case 2
+                        ocCamarero.ahwa.Supervisor = False
+                    Case 3
+                        ocCamarero.ahwa.Supervisor = True
+                End Select
+                '
+                ocCamarero.ahwa.Opc_AbonoPorLinea = oDcFields.CampoLogico(48)
+                ocCamarero.ahwa.Opc_AnularLineaCocina = oDcFields.CampoLogico(50)
+                ocCamarero.ahwa.Opc_ModificarPrecio = oDcFields.CampoLogico(51)
+                ocCamarero.ahwa.Opc_ConsultaSaldo = oDcFields.CampoLogico(47)
+                ocCamarero.ahwa.Opc_CargaTarjeta = oDcFields.CampoLogico(46)
+                ocCamarero.ahwa.Opc_Encargos = oDcFields.CampoLogico(45)
+                ' From here on the fields have no source column and get fixed values. Only
+                ' Empleado_Vendedor and Acceso_Informes are switched on.
+                ocCamarero.ahwa.Codigo_Postal = ""
+                '
+                ocCamarero.ahwa.Tel_Movil = ""
+                ocCamarero.ahwa.E_Mail = ""
+                ocCamarero.ahwa.Opc_Recargo = False
+                ocCamarero.ahwa.Opc_Reservas = False
+                ocCamarero.ahwa.Opc_VerBorrarCaja = False
+                ocCamarero.ahwa.Opc_Informes = False
+                ocCamarero.ahwa.Opc_ConsultaDocumentos = False
+                ocCamarero.ahwa.Opc_ApuntesCaja = False
+                ocCamarero.ahwa.Opc_Cierres = False
+                ocCamarero.ahwa.Opc_Arqueo = False
+                ocCamarero.ahwa.Opc_ImpArqueoCiego = False
+                ocCamarero.ahwa.Opc_ImpArqueoGeneral = False
+                ocCamarero.ahwa.Opc_ImpArqueoSimple = False
+                ocCamarero.ahwa.Opc_ImpArqueoUnaSolaVez = False
+                ocCamarero.ahwa.Opc_CerrarTurno = False
+                ocCamarero.ahwa.Opc_CerrarDia = False
+                ocCamarero.ahwa.Opc_ConfInformesAut = False
+                ocCamarero.ahwa.Opc_LiquidacionCamareros = False
+                ocCamarero.ahwa.Opc_ConceptosCaja = False
+                ocCamarero.ahwa.Opc_EnvioSMS = False
+                ocCamarero.ahwa.Opc_Deposito = False
+                ocCamarero.ahwa.Opc_CajonEnCaja = False
+                ocCamarero.ahwa.Opc_AnularApunte = False
+                ocCamarero.ahwa.Opc_NoBorrar_SiComprobante = False
+                ocCamarero.ahwa.Opc_AnularLineaComandaAparcada = False
+                ocCamarero.ahwa.Opc_VariarUniComprobante = False
+                ocCamarero.ahwa.Opc_Fra_Rectificativas = False
+                ocCamarero.ahwa.Empleado_Vendedor = True
+                ocCamarero.ahwa.Supervisor_CP = False
+                ocCamarero.ahwa.Observaciones = ""
+                ocCamarero.ahwa.Handy_Modif_Precio = False
+                ocCamarero.ahwa.Handy_Unidades_Negativas = False
+                ocCamarero.ahwa.Handy_Anular_Linea_Envio_Cocina = False
+                ocCamarero.ahwa.Handy_VariarUniEnviadasCocina = False
+                ocCamarero.ahwa.Handy_Anular_Linea = False
+                ocCamarero.ahwa.Handy_Traspaso_Mesas = False
+                ocCamarero.ahwa.Handy_Invitacion = False
+                ocCamarero.ahwa.Handy_Anular_Linea_Comprobante = False
+                ocCamarero.ahwa.Handy_AnularLineaComandaAparcada = False
+                ocCamarero.ahwa.Handy_VariarUniComprobante = False
+                ocCamarero.ahwa.Handy_Emitir_Ticket = False
+                ocCamarero.ahwa.Handy_Emitir_Comprobante = False
+                ocCamarero.ahwa.Acceso_Informes = True
+                ocCamarero.ahwa.RestriccCambioFechaInf = False
+                ocCamarero.ahwa.Opc_Cierres_Centralizados = False
+                ocCamarero.ahwa.Opc_InformesAutomaticos = False
+                ocCamarero.ahwa.Opc_Planning = False
+                ocCamarero.ahwa.Opc_Rtf_FichasTecnicas = False
+                ocCamarero.ahwa.Handy_P1_P5 = False
+                ocCamarero.ahwa.Handy_SepararComanda = False
+                ocCamarero.ahwa.Opc_UtilidadExterna = False
+                ocCamarero.ahwa.Opc_ModifArqueoUnaVez = False
+                ocCamarero.ahwa.Opc_Arreglos = False
+                ocCamarero.ahwa.Opc_ReservasTyC = False
+                ocCamarero.ahwa.Opc_ChequeRegalo = False
+                ocCamarero.ahwa.Opc_UtilidadesCajonAut = False
+                ocCamarero.ahwa.Opc_ResumenSaldos = False
+                ocCamarero.ahwa.Opc_DesconexionHandys = False
+                ocCamarero.ahwa.Opc_VariarUniEnviadasCocina = False
+                ocCamarero.ahwa.Opc_VariarPrecioComprobante = False
+                ocCamarero.ahwa.Handy_VariarPrecioComprobante = False
+                ocCamarero.ahwa.Impresora_Cajon = 0
+                ocCamarero.ahwa.Opc_BorradorGuardarropa = False
+                ocCamarero.ahwa.Opc_BorradorConsumiciones = False
+                ocCamarero.ahwa.Permiso_Para_Modificar_CP = False
+                ocCamarero.ahwa.Handy_Anular_SubLineaComandaAparcada = False
+                ocCamarero.ahwa.Handy_Anular_SubLineaEmisionComprobante = False
+                ocCamarero.ahwa.Handy_Anular_SubLineaEnviadaCocina = False
+                ocCamarero.ahwa.Opc_Anular_SubLineaComandaAparcada = False
+                ocCamarero.ahwa.Opc_Anular_SubLineaEmisionComprobante = False
+                ocCamarero.ahwa.Opc_Anular_SubLineaEnviadaCocina = False
+                ocCamarero.ahwa.Opc_ReabrirTurnos = False
+                ocCamarero.ahwa.Opc_ModificarClientes = False
+                ocCamarero.ahwa.Opc_EstadisticaVentas = False
+                ' Working-day type 1 with every daily and agreed hour at 0.
+                ocCamarero.ahwa.TipoJornada_CP = 1
+                ocCamarero.ahwa.Horas_LunesCP = 0
+                ocCamarero.ahwa.Horas_MartesCP = 0
+                ocCamarero.ahwa.Horas_MiercolesCP = 0
+                ocCamarero.ahwa.Horas_JuevesCP = 0
+                ocCamarero.ahwa.Horas_ViernesCP = 0
+                ocCamarero.ahwa.Horas_SabadoCP = 0
+                ocCamarero.ahwa.Horas_DomingoCP = 0
+                ocCamarero.ahwa.TotalHoras = 0
+                ocCamarero.ahwa.HorasPactadas_LuneasCP = 0
+                ocCamarero.ahwa.HorasPactadas_MartesCP = 0
+                ocCamarero.ahwa.HorasPactadas_MiercolesCP = 0
+                ocCamarero.ahwa.HorasPactadas_JuevesCP = 0
+                ocCamarero.ahwa.HorasPactadas_ViernesCP = 0
+                ocCamarero.ahwa.HorasPactadas_SabadoCP = 0
+                ocCamarero.ahwa.HorasPactadas_DomingoCP = 0
+                ocCamarero.ahwa.TotalHorasParciales = 0
+
+
+                ' All options are False for every employee, so each employee gets the same
+                ' permissions label.
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_a_PLUS_Camareros, False)
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Visión_limitada_del_personal, False)
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Uso_del_Cajón_podemos_lanzarlo_y_abrirlo_con_llave, False)
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_los_informes_anular_lineas, False)
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_utilidades, False)
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_a_Recepcion_y_Almacen, False)
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_al_modulo_Cliente_VIP, False)
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_Reservas_Mesas, False)
+                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_al_Mantenimiento_de_Clientes, False)
+
+                ocCamarero.ahwa.NuevosPermisos = ocPerfilEmpleado.Label
+
+                ocCamarero.ahwa.PerfilInformes = 0
+                ocCamarero.ahwa.SoloInformesDelPerfil = False
+                ocCamarero.ahwa.SoloAccesoInformesBackOfficeWeb = False
+
+                ocCamarero.ahwa.Inicio_Cta_IBAN = ""
+                ocCamarero.ahwa.Cuenta_Corriente = ""
+                ocCamarero.ahwa.BIC = ""
+
+                ' Copies the name assigned above, so this must stay after Nombre is set.
+                ocCamarero.ahwa.Nombre_ListadosControlPresencia = ocCamarero.ahwa.Nombre
+
+                ocCamarero.ahwa.CodigoEmpleado_Timenet = ""
+
+                ocCamarero.ahwa.Nexus_StaffId = 0
+                ocCamarero.ahwa.Nexus_StaffName = ""
+                ocCamarero.ahwa.Nexus_StaffReviewsURL = ""
+
+                ' Each failed save is retried after patching known bad columns. An employee type
+                ' is replaced by 99 and a password by "0000". Any other bad column skips the
+                ' employee.
+                While Not ocCamarero.Grabar()
+
+                    Dim Columnas_Mal() As System.Data.DataColumn
+
+                    Columnas_Mal = ocCamarero.ahwa.GetColumnsInError()
+
+                    ' A failure with no column in error is not a field problem, so the whole
+                    ' import stops with the exception text. Employees saved earlier in the loop
+                    ' are not undone here.
+                    If Columnas_Mal.Length <= 0 Then
+                        ImportEmployees = ocCamarero.CadenaExcepcion
+                        Exit Function
+                    End If
+
+                    For Each Columna As System.Data.DataColumn In Columnas_Mal
+
+                        Select Case Columna.ColumnName
+
+                            Case "Tipo_Empleado"
+                                ocCamarero.ahwa.Tipo_Empleado = 99
+                                aitr("Tipo de Empleado inexistente, se asignará tipo genérico (código 99)", 1)
+                            Case "PassWord"
+                                ocCamarero.ahwa.PassWord = "0000"
+                                aitr("Password de Camarero incorrecto, se asignará 0000 por defecto", 1)
+                            Case Else
+                                aitr("Camarero " & oDcFields.CampoCodigo(1) & " no generado." & ocCamarero.CadenaExcepcion, 2)
+                                ' Leaves both the column loop and the retry loop and continues
+                                ' with the next source row.
+                                GoTo Siguiente
+                        End Select
+                    Next Columna
+                End While
+                '
+            End If
+            '
+Siguiente:
+            '
+        Next oDrRowHaRmCab
+
+        ' An empty result means every row was either saved or logged.
+        ImportEmployees = ""
+
+    End Function
+
+    ''' <summary>
+    ''' Creates the default zone and street 99 and then imports clients with their sales totals.
+    ''' Returns "" on success or an error text that stops the import.
+    ''' </summary>
+    Public Function ImportClients() As String
+
+        Dim oDtClientesSDOGastro As New DataTable  ' Clientes
+        Dim oDtlClientesSDOGastro As New DataTable  ' Lineas de clientes
+
+        _progressCallback?.Invoke(Traducs.Traducs.Traduc(11927))
+
+        '==================================================================================================================================================================================================
+        '  Creaciones previas a CLIENTES: zona y calle por defecto (código 99).
+        '==================================================================================================================================================================================================
+
+        Dim ocClienteSDOGastro_Previo_A_Grabar As New ZoneRecord
+
+        ' Every client below points to street 99, which belongs to zone 99, so the zone must exist
+        ' before the street and both before any client. Existing records are read, not
+        ' overwritten.
+        If Not ocClienteSDOGastro_Previo_A_Grabar.Leer(99) Then
+            ocClienteSDOGastro_Previo_A_Grabar.Nuevo(99)
+            ocClienteSDOGastro_Previo_A_Grabar.akkz.Descripcion = Traducs.Traducs.Traduc(11928)
+
+            ocClienteSDOGastro_Previo_A_Grabar.akkz.Tipo_Oferta = 1
+            ocClienteSDOGastro_Previo_A_Grabar.akkz.Tipo_Precio_Oferta = 1
+            ocClienteSDOGastro_Previo_A_Grabar.akkz.Dto_Oferta = 0
+            If Not ocClienteSDOGastro_Previo_A_Grabar.Grabar() Then
+                ImportClients = ocClienteSDOGastro_Previo_A_Grabar.CadenaExcepcion
+                Exit Function
+            End If
+        End If
+
+        Dim ocCalleZona_Previo_A_Grabar As New StreetRecord
+
+        _progressCallback?.Invoke(Traducs.Traducs.Traduc(11929))
+        If Not ocCalleZona_Previo_A_Grabar.Leer(99) Then
+            ocCalleZona_Previo_A_Grabar.Nuevo(99)
+            ocCalleZona_Previo_A_Grabar.ahvy.Codigo_Zona = 99
+            ocCalleZona_Previo_A_Grabar.ahvy.Nombre_Calle = Traducs.Traducs.Traduc(11930)
+            ' Even numbers 0 to 100 and odd numbers 1 to 99 cover house numbers 0 through 100.
+            ' This includes the "0" given to every client.
+            ocCalleZona_Previo_A_Grabar.ahvy.Num_Inicial_Par = "0"
+            ocCalleZona_Previo_A_Grabar.ahvy.Num_Final_Par = "100"
+            ocCalleZona_Previo_A_Grabar.ahvy.Num_Inicial_Impar = "1"
+            ocCalleZona_Previo_A_Grabar.ahvy.Num_Final_Impar = "99"
+            ocCalleZona_Previo_A_Grabar.ahvy.Codigo_Postal = "00000"
+            ocCalleZona_Previo_A_Grabar.ahvy.Poblacion = Traducs.Traducs.Traduc(11932)
+
+            ocCalleZona_Previo_A_Grabar.ahvy.Tipo_Oferta = 1
+            ocCalleZona_Previo_A_Grabar.ahvy.Tipo_Precio_Oferta = 1
+            ocCalleZona_Previo_A_Grabar.ahvy.Dto_Oferta = 0
+            If Not ocCalleZona_Previo_A_Grabar.Grabar() Then
+                ImportClients = ocCalleZona_Previo_A_Grabar.CadenaExcepcion
+                Exit Function
+            End If
+        End If
+
+
+        '==================================================================================================================================================================================================
+        '  CLIENTES SDO
+        '      CLIENTES             PK: Codigo
+        '      L_CLIENTES           PK: Codigo, Linea
+        '==================================================================================================================================================================================================
+
+        _progressCallback?.Invoke(Traducs.Traducs.Traduc(11933))
+        ' The line table is loaded before the client table because each client looks up its lines
+        ' while it is built.
+        oDtlClientesSDOGastro = airv(81, 1, 10)
+
+        If oDtlClientesSDOGastro Is Nothing Then
+            ImportClients = Traducs.Traducs.Traduc(11934)
+            Exit Function
+        End If
+
+        Dim oDrPlus_GP_ClienteSDO_Gastro As DataRow
+        Dim oDrlPlus_GP_ClienteSDO_Gastro As DataRow
+        Dim oDcPlus_lGP_ClienteSDO_Gastro As New DatarowFATS
+
+        ' A numeric key column lets each client select its lines with "Codigo=<code>". For
+        ' example, text "000123" is stored as 123 and matches client code 123.
+        oDtlClientesSDOGastro.Columns.Add("Codigo", GetType(Long))
+
+        For Each oDrlPlus_GP_ClienteSDO_Gastro In oDtlClientesSDOGastro.Select()
+            oDcPlus_lGP_ClienteSDO_Gastro.Enlazar(oDrlPlus_GP_ClienteSDO_Gastro)
+            ' The value must be numeric text, or the assignment into the Long column throws and
+            ' the import ends with an exception.
+            oDrlPlus_GP_ClienteSDO_Gastro.Item("Codigo") = oDcPlus_lGP_ClienteSDO_Gastro.CampoString(1, 6)
+        Next oDrlPlus_GP_ClienteSDO_Gastro
+
+
+        '
+        _progressCallback?.Invoke(Traducs.Traducs.Traduc(11935))
+        oDtClientesSDOGastro = airv(56, 1, 86)
+
+        ' Both missing tables report the same message.
+        If oDtClientesSDOGastro Is Nothing Then
+            ImportClients = Traducs.Traducs.Traduc(11934)
+            Exit Function
+        End If
+
+        aitr("--- CLIENTES SDO---", 1)
+        Dim ocClienteSDO As New ClientEditor
+        Dim oDcPlus_GP_ClienteSDO_Gastro As New DatarowFATS
+        For Each oDrPlus_GP_ClienteSDO_Gastro In oDtClientesSDOGastro.Select
+            oDcPlus_GP_ClienteSDO_Gastro.Enlazar(oDrPlus_GP_ClienteSDO_Gastro)
+            '
+            _progressCallback?.Invoke("Importando Cliente " & oDcPlus_GP_ClienteSDO_Gastro.CampoCodigo(1) & "...")
+            '
+            ocClienteSDO.Nuevo(oDcPlus_GP_ClienteSDO_Gastro.CampoCodigo(1))
+
+            ocClienteSDO.agok.Nombre = oDcPlus_GP_ClienteSDO_Gastro.CampoString(2)
+            ocClienteSDO.agok.Nombre_Fiscal_Largo = ""
+            ' Billing and shipping addresses both point to the default street 99. The source
+            ' address is kept only as text.
+            ocClienteSDO.agok.Codigo_Calle = 99
+            ocClienteSDO.agok.Direccion = oDcPlus_GP_ClienteSDO_Gastro.CampoString(3) 'Dirección
+
+            ' There is no source house number, so "0" is used. It lies inside street 99's even
+            ' range.
+            ocClienteSDO.agok.Numero = "0"
+
+            ocClienteSDO.agok.Codigo_Postal = oDcPlus_GP_ClienteSDO_Gastro.CampoString(5)
+            ocClienteSDO.agok.Poblacion = oDcPlus_GP_ClienteSDO_Gastro.CampoString(4)
+
+            ocClienteSDO.agok.Tel_Fijo = oDcPlus_GP_ClienteSDO_Gastro.CampoString(7) 'Teléfono
+            ocClienteSDO.agok.Tel_Movil = oDcPlus_GP_ClienteSDO_Gastro.CampoString(8) 'Móvil
+            ocClienteSDO.agok.Nif = oDcPlus_GP_ClienteSDO_Gastro.CampoString(9)  'NIF
+
+            ocClienteSDO.agok.Notas = oDcPlus_GP_ClienteSDO_Gastro.CampoString(14)
+
+            ocClienteSDO.agok.Codigo_Calle_Envio = 99
+
+            ocClienteSDO.agok.Direccion_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(12)
+
+            ocClienteSDO.agok.Numero_Envio = "0"
+
+            ' The shipping postcode and town repeat the billing fields 5 and 4. Both shipping
+            ' phones take field 13.
+            ocClienteSDO.agok.Codigo_Postal_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(5)
+            ocClienteSDO.agok.Poblacion_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(4)
+
+            ocClienteSDO.agok.Tel_Fijo_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(13)
+            ocClienteSDO.agok.Tel_Movil_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(13)
+            ocClienteSDO.agok.Entrega_Cliente = 0
+            '-----------------------------------------------------------------------------------
+            ocClienteSDO.agok.Nota_Ultimo_Pedido1 = ""
+            ocClienteSDO.agok.Nota_Ultimo_Pedido2 = ""
+            ocClienteSDO.agok.Nota_Ultimo_Pedido3 = ""
+            ocClienteSDO.agok.Nota_Ultimo_Pedido4 = ""
+            ocClienteSDO.agok.Tipo_Ultimo_Consumo = 0
+            ocClienteSDO.agok.Numero_Ultimo_Consumo = 0
+            ocClienteSDO.agok.Terminal_Ultimo_Consumo = 0
+            ocClienteSDO.agok.Serie_Ultimo_Consumo = ""
+            ' The minimum date marks a client with no recorded consumption.
+            ocClienteSDO.agok.Fecha_Ultimo_Consumo = CapaUtil.SqlHelper.FechaMinima()
+            ocClienteSDO.agok.E_Mail = ""
+            ocClienteSDO.agok.Enviar_Documentacion_Email = False
+            ocClienteSDO.agok.TipoDocumento_Cliente = 1
+            ocClienteSDO.agok.Codigo_Pulsera = ""
+            ocClienteSDO.agok.CodigoPaisResidencia_Cliente = 0
+            '
+            For Each oDrlPlus_GP_ClienteSDO_Gastro In oDtlClientesSDOGastro.Select(String.Concat("Codigo=", oDcPlus_GP_ClienteSDO_Gastro.CampoCodigo(1)))
+                oDcPlus_lGP_ClienteSDO_Gastro.Enlazar(oDrlPlus_GP_ClienteSDO_Gastro)
+                ' Field 10 chooses which total receives the amount in field 6. Unlisted types are
+                ' ignored. If a type appears twice, the later line overwrites the earlier one.
+                Select Case oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(10)
+                    Case 1
+                        ocClienteSDO.agok.Importe_Ultimo_Consumo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                    Case 2
+                        ocClienteSDO.agok.Total_Ventas_Mes = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                    Case 3
+                        ocClienteSDO.agok.Total_Ventas_Anyo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                    Case 4
+                        ocClienteSDO.agok.Total_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                    Case 5
+                        ocClienteSDO.agok.Numero_Ventas_Mes = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                    Case 6
+                        ocClienteSDO.agok.Numero_Ventas_Anyo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                    Case 7
+                        ocClienteSDO.agok.Numero_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                End Select
+                ' Month and year are overwritten by every line, so the last line selected for the
+                ' client decides them.
+                ocClienteSDO.agok.Mes_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(8)
+                ocClienteSDO.agok.Anyo_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(9)
+            Next oDrlPlus_GP_ClienteSDO_Gastro
+
+            ' Unlike employees, no column is patched here. Any column in error logs the client and
+            ' skips it.
+            While Not ocClienteSDO.Grabar()
+                Dim Columnas_Mal() As System.Data.DataColumn
+
+                Columnas_Mal = ocClienteSDO.agok.GetColumnsInError()
+
+                ' A failure with no column in error stops the whole import with the exception
+                ' text. Clients saved earlier are not undone here.
+                If Columnas_Mal.Length <= 0 Then
+                    ImportClients = ocClienteSDO.CadenaExcepcion
+                    Exit Function
+                End If
+
+                For Each Columna As System.Data.DataColumn In Columnas_Mal
+                    aitr("Cliente SDO " & oDcPlus_GP_ClienteSDO_Gastro.CampoCodigo(1) & " no generado." & ocClienteSDO.CadenaExcepcion, 2)
+                    ' The jump happens on the first bad column, so each rejected client is logged
+                    ' once.
+                    GoTo Siguiente
+                Next Columna
+            End While
+            '
+Siguiente:
+            '
+        Next oDrPlus_GP_ClienteSDO_Gastro
+
+        ' An empty result means every client was either saved or logged.
+        ImportClients = ""
+
+    End Function
+
+End Class

@@ -1,0 +1,230 @@
+Imports System.Data.SqlClient
+Imports BrabeRo.WebLink_Comandos_InOut
+Imports BrabeRo.WebLink_Enums
+Imports LantaZa.WebLink_ComandosEncriptados_InOut
+Imports CapaUtil
+
+Partial Public Class ArticleListBuilder
+
+#Region " DECLARACIONES "
+
+  Private mSessionContext As SessionContext
+  Private mPriceRules As PriceRules
+  Private mOrderMapper As ArticleOrderMapper
+  Private mSynchronizer As ArticleSynchronizer
+  Private mProfileService As ProfileArticleService
+  Private mArticleFilter As ArticleFilter
+  Private mPrintRequest As InvoicePrintRequest
+  Private mReceiptBuilder As ReceiptBuilder
+
+#End Region
+
+#Region " OBTENER INFORMACIÓN PARA EXPORTAR "
+
+  ''' <summary>
+  ''' Builds one page of the catalogue. A profile above zero takes its articles and total from the
+  ''' profile search; otherwise the filtered search supplies both. Any failing step returns a set
+  ''' holding only that status, never a partial list.
+  ''' </summary>
+  Public Function BuildArticleList(ByVal pPerfil As Integer, ByVal pGrupo As Integer, ByVal pSubgrupo As Integer, ByVal pDesde As Long, ByVal pHasta As Long, ByVal pCadenaBusqueda As String, ByVal pTipoBusqueda As StringSearchType, ByVal pFiltroActivos As BooleanFilter, ByVal pPagina As Integer, ByVal pRegistrosPorPagina As Integer, ByVal pCampoOrdenacion As ArticleField, ByVal pTipoOrden As OrderType, ByVal pFiltroWeb As WebArticleFilter, ByVal pCargarTallasYColores As Boolean, ByVal pTipoPrecio As ArticlePriceType, ByVal pCodigoAlmacen As Integer, ByVal pIncluirSinStock As Boolean, ByVal pIncluirSinPrecio As Boolean, ByVal pFecha As DateTime) As ArticleListSet
+    ' Filter code for every allergen lookup below; it does not change during the call.
+    Dim lCodigoFiltro As Integer = 1
+    Dim lListaResultado As New List(Of EccommerceArticleListDataType)
+    Dim lArticulos As New List(Of InternalArticleListDataType)
+    Dim lTotalRegistros As Integer = 0
+
+    If pPerfil > 0 Then
+      Dim lResultadoPerfil As IResultSet(Of ArticlesProfileSet.ArticlesStatus, ProfileArticlesData) = Me.mProfileService.SearchProfileArticles(pPerfil, pGrupo, pSubgrupo, pDesde, pHasta, pCadenaBusqueda, pTipoBusqueda, pFiltroActivos, pPagina, pRegistrosPorPagina, pCampoOrdenacion, pTipoOrden, pCodigoAlmacen, pIncluirSinStock, pIncluirSinPrecio, pTipoPrecio, pFecha)
+      Dim lEstadoPerfil As ArticlesProfileSet.ArticlesStatus = lResultadoPerfil.__n56b1b445ab45c1c1c7dfb72f()
+      If lEstadoPerfil <> ArticlesProfileSet.ArticlesStatus.Ok Then
+        Return New ArticleListSet(lEstadoPerfil)
+      End If
+      Dim lDatosPerfil As ProfileArticlesData = lResultadoPerfil.__n131650c50f7f051204527ec2()
+      ' The second search gets only the codes from the profile page, so it cannot widen the page.
+      Dim lResultadoArticulos As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult) = Me.mSynchronizer.lkz((From lArt As ExportProfileArticlesDataType In lDatosPerfil.bemx Select lArt.ArtCode), pFiltroWeb)
+      Dim lEstadoArticulos As FilteredCommand.FilteredCommandStep = lResultadoArticulos.__n56b1b445ab45c1c1c7dfb72f()
+      If lEstadoArticulos <> FilteredCommand.FilteredCommandStep.Ok Then
+        Return New ArticleListSet(lEstadoArticulos)
+      End If
+      lArticulos = lResultadoArticulos.__n131650c50f7f051204527ec2().bdjl.ToList()
+      ' Profile data is copied by matching ArtCode; a profile article missing from the second
+      ' result is skipped without error.
+      For Each lArticuloPerfil As InternalProfileArticlesDataType In lDatosPerfil.bemx
+        Dim lIndice As Integer = lArticulos.FindIndex(Function(lArt) lArt.ArtCode = lArticuloPerfil.ArtCode)
+        If lIndice > -1 Then
+          Me.mOrderMapper.CopyProfileArticleToList(lArticuloPerfil, lArticulos(lIndice))
+        End If
+      Next
+      lTotalRegistros = lResultadoPerfil.__n131650c50f7f051204527ec2().bemy
+    Else
+      Dim lResultado As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult) = Me.mSynchronizer.lkz(pGrupo, pSubgrupo, pDesde, pHasta, pCadenaBusqueda, pTipoBusqueda, pFiltroActivos, pPagina, pRegistrosPorPagina, pCampoOrdenacion, pTipoOrden, pFiltroWeb, pCodigoAlmacen, pIncluirSinStock, pIncluirSinPrecio, pTipoPrecio, pFecha)
+      Dim lEstado As FilteredCommand.FilteredCommandStep = lResultado.__n56b1b445ab45c1c1c7dfb72f()
+      If lEstado <> FilteredCommand.FilteredCommandStep.Ok Then
+        Return New ArticleListSet(lEstado)
+      End If
+      Dim lDatos As ArticleListResult = lResultado.__n131650c50f7f051204527ec2()
+      lArticulos = lDatos.bdjl.ToList()
+      lTotalRegistros = lDatos.bdjm
+    End If
+
+    ' With no articles the stock, size and sale queries are skipped, and the empty list still
+    ' carries the total.
+    If lArticulos.Count = 0 Then
+      Return New ArticleListSet(lListaResultado, lTotalRegistros)
+    End If
+
+    Dim lStock As New CapaDatos.DsArticulos.Articulos_StockDataTable
+    ' One query loads stock for all listed codes in the chosen warehouse. The check above keeps
+    ' the comma-joined IN list from being empty.
+    If Not Me.mSessionContext.uzn(lStock, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_Stock), String.Format("{0} IN ({1}) AND {2} = @CodigoAlmacen", lStock.CodigoColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode)), lStock.Codigo_AlmacenColumn.ColumnName), New List(Of SqlParameter) From {New SqlParameter("@CodigoAlmacen", pCodigoAlmacen)}, "", False, True, "") Then
+      Return New ArticleListSet(ArticleListSet.ArticleKind.StockError)
+    End If
+
+    Dim lTyC As New CapaDatos.DsArticulos.Articulos_TyCDataTable
+    Dim lTyCStock As New CapaDatos.DsArticulos.Articulos_TyC_StockDataTable
+    Dim lRebajas As New CapaDatos.DsActivacion_RebajasTyC.Activacion_RebajasTyCDataTable
+    Dim lRebajasLineas As New CapaDatos.DsActivacion_RebajasTyC.Activacion_RebajasLineasTyCDataTable
+
+    ' Size, colour and sale data are read only when asked. Otherwise these four tables stay empty
+    ' and the sale level stays zero.
+    If pCargarTallasYColores Then
+      If Not Me.mSessionContext.uzn(lTyC, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_TyC), String.Format("{0} IN ({1})", lTyC.ArticuloColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode))), New List(Of SqlParameter), "", False, True, "") Then
+        Return New ArticleListSet(ArticleListSet.ArticleKind.TyCError)
+      End If
+      If Not Me.mSessionContext.uzn(lTyCStock, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_TyC_Stock), String.Format("{0} IN ({1}) AND {2} = @CodigoAlmacen", lTyCStock.ArticuloColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode)), lTyCStock.AlmacenColumn.ColumnName), New List(Of SqlParameter) From {New SqlParameter("@CodigoAlmacen", pCodigoAlmacen)}, "", False, True, "") Then
+        Return New ArticleListSet(ArticleListSet.ArticleKind.TyCStockError)
+      End If
+      ' Only activation rows with Codigo 1 are read, here and for its lines.
+      If Not Me.mSessionContext.uzn(lRebajas, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Activacion_RebajasTyC), String.Format("{0} = 1", lRebajas.CodigoColumn.ColumnName), New List(Of SqlParameter), "", False, True, "") Then
+        Return New ArticleListSet(ArticleListSet.ArticleKind.SalesError)
+      End If
+      If Not Me.mSessionContext.uzn(lRebajasLineas, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Activacion_RebajasLineasTyC), String.Format("{0} = 1", lRebajasLineas.CodigoColumn.ColumnName), New List(Of SqlParameter), "", False, True, "") Then
+        Return New ArticleListSet(ArticleListSet.ArticleKind.SalesError)
+      End If
+    End If
+
+    For Each lArticulo As InternalArticleListDataType In lArticulos
+      Dim lArticuloEcommerce As EccommerceArticleListDataType = Me.mOrderMapper.ToEcommerceArticle(lArticulo, pTipoPrecio)
+      lArticuloEcommerce.Alergenos = Me.mArticleFilter.abyo(New List(Of Decimal) From {CDec(lArticuloEcommerce.ArtCode)}, lCodigoFiltro).__n131650c50f7f051204527ec2().bemr
+
+      ' Stock is copied only for inventoried non-SAC articles with a matching row. Otherwise
+      ' CurrentStock keeps what ToEcommerceArticle set.
+      If lArticulo.Is_Inventoriable AndAlso Not lArticulo.Is_SAC_Article Then
+        Dim lFilasStock() As DataRow = lStock.Select(String.Format("{0} = {1} AND {2} = {3}", lStock.CodigoColumn.ColumnName, lArticulo.ArtCode, lStock.Codigo_AlmacenColumn.ColumnName, pCodigoAlmacen))
+        If lFilasStock.Length > 0 Then
+          Dim lFilaStock As CapaDatos.DsArticulos.Articulos_StockRow = CType(lFilasStock.First(), CapaDatos.DsArticulos.Articulos_StockRow)
+          lArticuloEcommerce.SaleInfo.CurrentStock = lFilaStock.Stock_Actual
+        End If
+      End If
+
+      If pCargarTallasYColores Then
+        Dim lNivelRebaja As Integer = 0
+        ' Sale level is Activar_Rebajas minus one, for values 2 to 4 only: a value of 3 selects
+        ' SalePrice2. The level applies only while the limit date holds, and only if all seasons
+        ' are on sale or the article's season has a line.
+        If lArticulo.OnSale AndAlso lRebajas.Select().Length > 0 Then
+          Dim lActivacion As CapaDatos.DsActivacion_RebajasTyC.Activacion_RebajasTyCRow = CType(lRebajas.Rows(0), CapaDatos.DsActivacion_RebajasTyC.Activacion_RebajasTyCRow)
+          If lActivacion.Activar_Rebajas >= 2 AndAlso lActivacion.Activar_Rebajas <= 4 Then
+            ' Both dates are compared in UTC. The minimum date counts as no limit.
+            If Date.Now.ToUniversalTime() <= lActivacion.Fecha_Limite_Rebajas.ToUniversalTime() OrElse lActivacion.Fecha_Limite_Rebajas = SqlHelper.FechaMinima() Then
+              Dim lTemporadaEnRebajas As Boolean = lRebajasLineas.Select(String.Format("{0} = {1}", lRebajasLineas.Codigo_TemporadaColumn.ColumnName, SqlHelper.Cadena(lArticulo.SeasonID))).Length > 0
+              If lActivacion.Todas_Las_Temporadas OrElse lTemporadaEnRebajas Then
+                lNivelRebaja = CInt(lActivacion.Activar_Rebajas - 1)
+              End If
+            End If
+          End If
+        End If
+
+        ' A SAC article gets one price row per combination of up to three dimension values.
+        If lArticulo.Is_SAC_Article Then
+          lArticuloEcommerce.SAC_PricesTable = New List(Of SAC_DimensionInfo_PriceRow)
+          Dim lResultadoSac As IResultSet(Of ItemSacSet.ItemSacStatus, ItemSacData) = Me.mReceiptBuilder.lkr(lArticuloEcommerce.ArtCode)
+          If lResultadoSac.__n56b1b445ab45c1c1c7dfb72f() = ItemSacSet.ItemSacStatus.Ok Then
+            lArticuloEcommerce.SAC_Dimensions = lResultadoSac.__n131650c50f7f051204527ec2().benk
+          Else
+            ' A disabled SAC article is left out of the result. NotFound goes on with no
+            ' dimensions. Any other status aborts the whole list.
+            If lResultadoSac.__n56b1b445ab45c1c1c7dfb72f() = ItemSacSet.ItemSacStatus.Disabled Then
+              Continue For
+            End If
+            If lResultadoSac.__n56b1b445ab45c1c1c7dfb72f() <> ItemSacSet.ItemSacStatus.NotFound Then
+              Return New ArticleListSet(ArticleListSet.ArticleKind.SacError)
+            End If
+            lArticuloEcommerce.SAC_Dimensions = New List(Of SAC_DimensionInfo)
+          End If
+
+          ' Only dimensions that have values count. Example: 2 sizes and 3 colours give 6 calls to
+          ' loi, with 0 for the unused third id.
+          Dim lDimensiones As List(Of SAC_DimensionInfo) = lResultadoSac.__n131650c50f7f051204527ec2().benk.Where(Function(lDimension) lDimension.Values.Count > 0).ToList()
+          If lDimensiones.Count = 0 OrElse lDimensiones(0) Is Nothing Then
+            Continue For
+          End If
+
+          For Each lValor1 As SAC_DimensionInfo_Value In lDimensiones(0).Values
+            If lDimensiones.Count = 1 Then
+              Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.loi(lArticulo, lTyC, lTyCStock, lValor1.LineId, 0, 0, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
+              ' loi may return Nothing for a combination, so the table can hold fewer rows than
+              ' the number of combinations.
+              If lFilaPrecio IsNot Nothing Then
+                lArticuloEcommerce.SAC_PricesTable.Add(lFilaPrecio)
+              End If
+            Else
+              For Each lValor2 As SAC_DimensionInfo_Value In lDimensiones(1).Values
+                If lDimensiones.Count = 2 Then
+                  Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.loi(lArticulo, lTyC, lTyCStock, lValor1.LineId, lValor2.LineId, 0, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
+                  If lFilaPrecio IsNot Nothing Then
+                    lArticuloEcommerce.SAC_PricesTable.Add(lFilaPrecio)
+                  End If
+                Else
+                  For Each lValor3 As SAC_DimensionInfo_Value In lDimensiones(2).Values
+                    Dim lFilaPrecio As SAC_DimensionInfo_PriceRow = Me.loi(lArticulo, lTyC, lTyCStock, lValor1.LineId, lValor2.LineId, lValor3.LineId, pTipoPrecio, lNivelRebaja, pCodigoAlmacen, pIncluirSinPrecio, pIncluirSinStock)
+                    If lFilaPrecio IsNot Nothing Then
+                      lArticuloEcommerce.SAC_PricesTable.Add(lFilaPrecio)
+                    End If
+                  Next
+                End If
+              Next
+            End If
+          Next
+        Else
+          ' Non-SAC articles get empty lists, so the inclusion check below can read Count.
+          lArticuloEcommerce.SAC_Dimensions = New List(Of SAC_DimensionInfo)
+          lArticuloEcommerce.SAC_PricesTable = New List(Of SAC_DimensionInfo_PriceRow)
+          ' At level 0 the sale fields keep the values ToEcommerceArticle set.
+          Select Case lNivelRebaja
+            Case 1
+              lArticuloEcommerce.SaleInfo.SalePrice = lArticulo.SalePrice1
+              lArticuloEcommerce.SaleInfo.SaleDiscount = lArticulo.DctSalePrice1
+              lArticuloEcommerce.SaleInfo.OnSale = True
+            Case 2
+              lArticuloEcommerce.SaleInfo.SalePrice = lArticulo.SalePrice2
+              lArticuloEcommerce.SaleInfo.SaleDiscount = lArticulo.DctSalePrice2
+              lArticuloEcommerce.SaleInfo.OnSale = True
+            Case 3
+              lArticuloEcommerce.SaleInfo.SalePrice = lArticulo.SalePrice3
+              lArticuloEcommerce.SaleInfo.SaleDiscount = lArticulo.DctSalePrice3
+              lArticuloEcommerce.SaleInfo.OnSale = True
+          End Select
+        End If
+      End If
+
+      ' Inclusion rules. SAC articles skip the stock and price checks, but need at least one price
+      ' row unless either include flag is set. Other articles need nonzero stock and nonzero price
+      ' unless the matching flag is set.
+      If lArticulo.Is_SAC_Article OrElse lArticuloEcommerce.SaleInfo.CurrentStock <> 0 OrElse pIncluirSinStock Then
+        If lArticulo.Is_SAC_Article OrElse lArticuloEcommerce.SaleInfo.Price <> 0 OrElse pIncluirSinPrecio Then
+          If Not lArticulo.Is_SAC_Article OrElse lArticuloEcommerce.SAC_PricesTable.Count <> 0 OrElse pIncluirSinPrecio OrElse pIncluirSinStock Then
+            lListaResultado.Add(lArticuloEcommerce)
+          End If
+        End If
+      End If
+    Next
+
+    ' The total comes from the search, not from the articles kept, so it can exceed the list
+    ' length.
+    Return New ArticleListSet(lListaResultado, lTotalRegistros)
+  End Function
+
+#End Region
+
+End Class

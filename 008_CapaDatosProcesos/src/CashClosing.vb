@@ -1,0 +1,582 @@
+Imports CapaUtil
+Imports Traducs.Traducs
+
+Partial Public Class CashClosing
+    Inherits CapaUtil.zMantenimiento
+
+
+    ''' <summary>
+    ''' Impresiones automaticas de Arqueo
+    ''' </summary>
+    Public Function PrintCashClosing(
+            UsuarioFamiliasAutorizadasLook As ReportRequest,
+            Turno As TerminalMaintenanceValidator, ruTicket As Decimal, FechaArqueo As Date,
+            NumDecimales As Decimal, Optional pSoloCaja As Boolean = False) As Boolean
+
+        ' False is returned only before anything is printed: when the cash-count row is missing,
+        ' the permission is missing, a licence message comes back, or the user answers No.
+        Dim oArqueo As New SettingsHeaderValidator
+        Dim pUnidades As String
+        Dim pDevolver As String
+        Dim oResp As DialogResult
+        Dim aFichero() As Integer
+        Dim i, j As Integer
+        Dim a, e As Integer
+
+        ' Print setup for this terminal runs before any check, so it happens even when the method
+        ' returns False.
+        ParameterListing.ConfigurarImpresion(Turno.Terminal.Codigo, False, 0, 0, 0, ParameterListing.PrintMode.Normal)
+
+        ' A ruTicket above zero is passed to every report as its text. Zero or less sends "T", the
+        ' same literal passed right after it in every listing call.
+        If CDec(ruTicket) > 0 Then
+            pUnidades = CStr(ruTicket)
+        Else
+            pUnidades = "T"
+        End If
+
+        ' A zero or negative NumDecimales leaves pDevolver empty, which suppresses both cash-count
+        ' listings further down. The reports still print.
+        If NumDecimales > 0 Then
+            pDevolver = CStr(NumDecimales)
+        Else
+            pDevolver = ""
+        End If
+
+        'Compruebo que exista el codigo en la tabla del arqueo
+        If Not oArqueo.Leer("1") Then
+            zInterCU.MessageBoxOk(Traduc(6094), MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+            Return False
+        End If
+
+        ' Slots are filled from index 1 upward and slot 0 stays unused, so this 101-element array
+        ' holds at most 100 report codes. One more granted flag past that would raise
+        ' IndexOutOfRangeException. The order of the If blocks below is the print order, not the
+        ' numeric order of the codes.
+        Dim pArticulosImprimir(100) As Integer
+
+        a = 0
+        e = 0
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.ABC_Articulos Then
+            a = a + 1
+            pArticulosImprimir(a) = 18
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Abonos Then
+            a = a + 1
+            pArticulosImprimir(a) = 24
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Anulaciones Then
+            a = a + 1
+            pArticulosImprimir(a) = 25
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Anulaciones_Mesas Then
+            a = a + 1
+            pArticulosImprimir(a) = 26
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Apuntes_Caja Then
+            a = a + 1
+            pArticulosImprimir(a) = 1
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Arti_Depar_General Then
+            a = a + 1
+            pArticulosImprimir(a) = 15
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Arti_Depar_Personal Then
+            a = a + 1
+            pArticulosImprimir(a) = 14
+        End If
+
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Arti_Depar_Venta Then
+            a = a + 1
+            pArticulosImprimir(a) = 13
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Articulos_Empleados Then
+            a = a + 1
+            pArticulosImprimir(a) = 19
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Articulos_General Then
+            a = a + 1
+            pArticulosImprimir(a) = 12
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Articulos_Personal Then
+            a = a + 1
+            pArticulosImprimir(a) = 11
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Articulos_Venta Then
+            a = a + 1
+            pArticulosImprimir(a) = 10
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Cajon Then
+            a = a + 1
+            pArticulosImprimir(a) = 38
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Combinados Then
+            a = a + 1
+            pArticulosImprimir(a) = 21
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Comisiones Then
+            a = a + 1
+            pArticulosImprimir(a) = 16
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Comisiones_Articulos Then
+            a = a + 1
+            pArticulosImprimir(a) = 17
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Departamentos_General Then
+            a = a + 1
+            pArticulosImprimir(a) = 9
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Departamentos_Personal Then
+            a = a + 1
+            pArticulosImprimir(a) = 8
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Departamentos_Venta Then
+            a = a + 1
+            pArticulosImprimir(a) = 7
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Documentos_Empleados Then
+            a = a + 1
+            pArticulosImprimir(a) = 36
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Empleados Then
+            a = a + 1
+            pArticulosImprimir(a) = 20
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Facturas_Albaranes Then
+            a = a + 1
+            pArticulosImprimir(a) = 5
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.FastFood Then
+            a = a + 1
+            pArticulosImprimir(a) = 35
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Horas Then
+            a = a + 1
+            pArticulosImprimir(a) = 37
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Invitaciones Then
+            a = a + 1
+            pArticulosImprimir(a) = 30
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Invitaciones_Mesas Then
+            a = a + 1
+            pArticulosImprimir(a) = 29
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Menus Then
+            a = a + 1
+            pArticulosImprimir(a) = 34
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Mesas_Salones Then
+            a = a + 1
+            pArticulosImprimir(a) = 28
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Personal Then
+            a = a + 1
+            pArticulosImprimir(a) = 31
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Propinas Then
+            a = a + 1
+            pArticulosImprimir(a) = 32
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Suplementos Then
+            a = a + 1
+            pArticulosImprimir(a) = 27
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Tickets_Barra Then
+            a = a + 1
+            pArticulosImprimir(a) = 2
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Tickets_Mesas Then
+            a = a + 1
+            pArticulosImprimir(a) = 3
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Total_Ventas Then
+            a = a + 1
+            pArticulosImprimir(a) = 6
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Caja_Por_Conceptos Then
+            a = a + 1
+            pArticulosImprimir(a) = 39
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Facturas_Rectificativas Then
+            a = a + 1
+            pArticulosImprimir(a) = 40
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Resumen_Diario Then
+            a = a + 1
+            pArticulosImprimir(a) = 41
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Albaranes Then
+            a = a + 1
+            pArticulosImprimir(a) = 900
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Caja_Fra_Detallado Then
+            a = a + 1
+            pArticulosImprimir(a) = 902
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Abonos_Documentos Then
+            a = a + 1
+            pArticulosImprimir(a) = 903
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Detalle_Horas Then
+            a = a + 1
+            pArticulosImprimir(a) = 904
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Articulos_Horas Then
+            a = a + 1
+            pArticulosImprimir(a) = 905
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Agrupacion_Articulos Then
+            a = a + 1
+            pArticulosImprimir(a) = 906
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Descuentos Then
+            a = a + 1
+            pArticulosImprimir(a) = 907
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Descuentos_Articulos Then
+            a = a + 1
+            pArticulosImprimir(a) = 908
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Documentos_Pendientes Then
+            a = a + 1
+            pArticulosImprimir(a) = 901
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Documentos_Empleados_Resumido Then
+            a = a + 1
+            pArticulosImprimir(a) = 911
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Entradas Then
+            a = a + 1
+            pArticulosImprimir(a) = 912
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Consumiciones Then
+            a = a + 1
+            pArticulosImprimir(a) = 913
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Plus_Productos_Servicios Then
+            a = a + 1
+            pArticulosImprimir(a) = 914
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Detalle_PlusTyc Then
+            a = a + 1
+            pArticulosImprimir(a) = 915
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Desglose_Articulos Then
+            a = a + 1
+            pArticulosImprimir(a) = 916
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Seguimiento_Articulos Then
+            a = a + 1
+            pArticulosImprimir(a) = 917
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Aperturas_Cajon_Detallado Then
+            a = a + 1
+            pArticulosImprimir(a) = 919
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.TotalVentas Then
+            a = a + 1
+            pArticulosImprimir(a) = 921
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.CajaTerminales Then
+            a = a + 1
+            pArticulosImprimir(a) = 922
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.InvitacionesMotivos Then
+            a = a + 1
+            pArticulosImprimir(a) = 923
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.InvitacionesMotivosAgrupado Then
+            a = a + 1
+            pArticulosImprimir(a) = 924
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Proporciones Then
+            a = a + 1
+            pArticulosImprimir(a) = 909
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Margenes Then
+            a = a + 1
+            pArticulosImprimir(a) = 910
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Articulos_Salones Then
+            a = a + 1
+            pArticulosImprimir(a) = 918
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Liquidacion Then
+            a = a + 1
+            pArticulosImprimir(a) = 42
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Repartidores Then
+            a = a + 1
+            pArticulosImprimir(a) = 43
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.CallesZonas Then
+            a = a + 1
+            pArticulosImprimir(a) = 44
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Productos_Servicios Then
+            a = a + 1
+            pArticulosImprimir(a) = 925
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Departamentos_Empleados Then
+            a = a + 1
+            pArticulosImprimir(a) = 926
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Packs Then
+            a = a + 1
+            pArticulosImprimir(a) = 927
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.DiferenciaPrecio Then
+            a = a + 1
+            pArticulosImprimir(a) = 928
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Comisiones_Repartidor Then
+            a = a + 1
+            pArticulosImprimir(a) = 929
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Comisiones_Articulos_Repartidor Then
+            a = a + 1
+            pArticulosImprimir(a) = 930
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Traspasos Then
+            a = a + 1
+            pArticulosImprimir(a) = 932
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Traspasos_Mesas Then
+            a = a + 1
+            pArticulosImprimir(a) = 933
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.LineasDetalladas_CajonAut Then
+            a = a + 1
+            pArticulosImprimir(a) = 935
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.DocumentosConComprobante Then
+            a = a + 1
+            pArticulosImprimir(a) = 938
+        End If
+
+        ' From here on, rights come from InformeFamiliaAutorizado by report kind instead of the
+        ' FamiliasAutorizadas flags. Queue order is still block order, so 934 prints after 944.
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.SalonAgrupado) Then
+            a = a + 1
+            pArticulosImprimir(a) = 940
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.SalonDesgloseVentaFamilia) Then
+            a = a + 1
+            pArticulosImprimir(a) = 941
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.SalonDetallado) Then
+            a = a + 1
+            pArticulosImprimir(a) = 942
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.SalonProporciones) Then
+            a = a + 1
+            pArticulosImprimir(a) = 943
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.SalonProporcionesPersonal) Then
+            a = a + 1
+            pArticulosImprimir(a) = 944
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.SalonTicketsPersonal) Then
+            a = a + 1
+            pArticulosImprimir(a) = 934
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.SalonPersonalDetallado) Then
+            a = a + 1
+            pArticulosImprimir(a) = 945
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.AnchoDesgloseVentaFamilia) Then
+            a = a + 1
+            pArticulosImprimir(a) = 946
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.AnchoDetallado) Then
+            a = a + 1
+            pArticulosImprimir(a) = 947
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.AnchoProporciones) Then
+            a = a + 1
+            pArticulosImprimir(a) = 948
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.AnchoTicketsPersonal) Then
+            a = a + 1
+            pArticulosImprimir(a) = 950
+        End If
+
+        If UsuarioFamiliasAutorizadasLook.InformeFamiliaAutorizado(SyncOptionsD.SyncOptionsDKind.AnchoPersonalDetallado) Then
+            a = a + 1
+            pArticulosImprimir(a) = 951
+        End If
+
+        ' e sets the loop bound below. It must stay equal to a, or the cut test on the last index
+        ' no longer matches.
+        e = a
+
+
+
+
+        ' The permission is checked only when at least one report is queued. With a at 0 the run
+        ' goes on to the licence check and may still print the cash count.
+        If a > 0 AndAlso Not WaiterPermissions.HasPermission("InformesAutomaticos") Then
+            zInterCU.MessageBoxOk(Traduc(6095), MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+            Return False
+        End If
+
+        'Lanzar licencias sin ancho
+        Dim sLicenciasSinAncho As String
+        ' The licence check runs whatever a is. Any non-empty text returned is the message shown,
+        ' and nothing has been printed when it fails.
+        sLicenciasSinAncho = WaiterPermissions.LicenciasImpresionesAutomaticas("T", Turno.Terminal.Codigo, Turno.Terminal.Codigo)
+        If sLicenciasSinAncho <> "" Then
+            zInterCU.MessageBoxOk(sLicenciasSinAncho, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+            Return False
+        End If
+
+
+        ' The question defaults to No (Button2). It is skipped when no report is queued or when
+        ' bSoloTrozoTicket is set.
+        If a > 0 AndAlso Not bSoloTrozoTicket Then
+            zInterCU.MessageBoxQuestion(Traduc(6096), MessageBoxButtons.YesNo, MessageBoxIcon.Question,
+                                        MessageBoxDefaultButton.Button2, oResp, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+
+            If oResp = DialogResult.No Then
+                Return False
+            End If
+        End If
+
+        WaiterPermissions.IsLoaded = True
+        ' Set before the cash-count listings so each of them cuts the paper. It is switched off
+        ' again before the report loop.
+        zClsImpresionGeneral.CortarPapel = True 'Marcamos previamente la variable que indica que se debe de cortar el papel
+
+
+        ' Each cash-count listing needs CalculoVentas above zero, its own right, a non-empty
+        ' pDevolver and pSoloCaja False. The report loop below is not gated by CalculoVentas.
+        If CalculoVentas() > 0 Then
+            If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Arqueo_Caja AndAlso pDevolver <> "" AndAlso Not pSoloCaja Then
+                DataModels.ListadoNormal(23, oArqueo, Turno.Terminal.Codigo, Turno.Terminal.Codigo, FechaArqueo, FechaArqueo, pDevolver, "T", True, False, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
+            End If
+
+            ' Listings 23 and 936 take the same arguments and are gated independently, so both can
+            ' print.
+            If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.ArqueoCaja_ConCajon AndAlso pDevolver <> "" AndAlso Not pSoloCaja Then
+                DataModels.ListadoNormal(936, oArqueo, Turno.Terminal.Codigo, Turno.Terminal.Codigo, FechaArqueo, FechaArqueo, pDevolver, "T", True, False, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
+            End If
+        End If
+
+
+        ' Array assignment copies the reference, so aFichero and pArticulosImprimir are the same
+        ' array.
+        aFichero = pArticulosImprimir
+        i = e
+        ' Intermediate reports must not cut the paper. Only the report at position a turns the cut
+        ' back on, so the whole run ends with one cut after the last report.
+        zClsImpresionGeneral.CortarPapel = False
+
+        For j = 1 To i
+            ' Every queued code is positive, so this test passes for each j from 1 to a. An
+            ' unfilled slot holds 0 and would be skipped.
+            If aFichero(j) > 0 Then
+                ' Because e is copied from a, i equals a and this test fires on the final pass.
+                ' For example, with only Abonos and Tickets_Barra allowed, the array holds 24 then
+                ' 2, a is 2, and the cut comes after report 2.
+                If j = a Then zClsImpresionGeneral.CortarPapel = True
+
+                ' Reports get pUnidades and True as the tenth argument, where the cash-count
+                ' listings pass pDevolver and False.
+                DataModels.ListadoNormal(aFichero(j), oArqueo, Turno.Terminal.Codigo, Turno.Terminal.Codigo, FechaArqueo, FechaArqueo, pUnidades, "T", True, True, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
+
+            End If
+        Next
+
+        ' CortarPapel is left True on return, the state it had before the report loop. When a is 0
+        ' the loop never runs and this line is the only reset.
+        zClsImpresionGeneral.CortarPapel = True
+        ' True is returned even when nothing printed, for example with a at 0 and CalculoVentas
+        ' not above zero.
+        Return True
+    End Function
+
+End Class

@@ -1,0 +1,26 @@
+Partial Class CashDrawerAccountingForm
+    Inherits CapaUtil.FormBaseVisual
+
+    Dim HayIncremento As Boolean = False
+    Dim ValorTotalCajon As Decimal
+    Dim StrFiltroCobros, StrFiltroPagos As String
+    Dim importeAcobrar As Decimal
+    Dim importeAretirar As Decimal
+
+    Private WithEvents TimerVisual As System.Windows.Forms.Timer
+    ''' <summary>
+    ''' Shared, so one printer controller is created for the class and used by every instance of
+    ''' this form.
+    ''' </summary>
+    Shared OControladorImpresora As Object = New Perifericos.ControladorImpresora
+
+    Dim GuiSalirFormulario As Boolean
+    Dim GuiVaciarStackerSalir As Boolean
+
+    Dim ViendoContabilidad As Boolean
+    Dim VisorVisible As Boolean
+    Dim ModoSalir As RefreshCallback
+
+    Private Delegate Sub RefreshCallback()
+
+End Class

@@ -1,0 +1,8 @@
+Public Class CatalogHolder
+
+    ''' <summary>
+    ''' Wraps a single CatalogIndex reference.
+    ''' </summary>
+    Private _index As CatalogIndex
+
+End Class

@@ -1,0 +1,788 @@
+Partial Public Class CustomerMaintenance
+    Inherits CapaUtil.zMantenimiento
+
+    ''' <summary>
+    ''' Each check reads the value from CustomerRow rather than from the value argument.
+    ''' Column-named checks report through errorMessage, while the grouped PuedoValidar checks
+    ''' report through ActivaError.
+    ''' </summary>
+    Public Sub ValidateCustomerColumn(ByRef column As DataColumn, ByRef row As DataRow, ByRef value As Object, ByRef errorMessage As String)
+
+        ' The lookups for payment form, sales rep, zone and tax code, and the tariff minimum, are
+        ' skipped entirely during simplified entry.
+        If isSimplifiedEntry = False Then
+            If column.ColumnName = "Forma_Pago" Then
+                If (New PaymentFormNames).Leer(CustomerRow.Forma_Pago) = False AndAlso isSimplifiedEntry = False Then errorMessage = Traducs.Traducs.Traduc(4542)
+            End If
+
+            ' The accepted range is 0 to 31 inclusive, so 0 passes.
+            If column.ColumnName = "Dia_Pago1" Then
+                If CustomerRow.Dia_Pago1 < 0 Or CustomerRow.Dia_Pago1 > 31 Then errorMessage = Traducs.Traducs.Traduc(6484)
+            End If
+
+            If column.ColumnName = "Dia_Pago2" Then
+                If CustomerRow.Dia_Pago2 < 0 Or CustomerRow.Dia_Pago2 > 31 Then errorMessage = Traducs.Traducs.Traduc(6484)
+            End If
+
+            If column.ColumnName = "Representante" Then
+                If (New CommissionCalculator(False, False)).Leer(CustomerRow.Representante) = False Then errorMessage = Traducs.Traducs.Traduc(6481)
+            End If
+
+            If column.ColumnName = "Zona" Then
+                If (New ZoneReader).Leer(CustomerRow.Zona) = False Then errorMessage = Traducs.Traducs.Traduc(6479)
+            End If
+
+            If column.ColumnName = "Codigo_Iva" Then
+                If (New TaxCalculator).Leer(CustomerRow.Codigo_Iva) = False AndAlso isSimplifiedEntry = False Then errorMessage = String.Format(Traducs.Traducs.Traduc(6477), AppState.GeneralParams.Nombre_Impuesto_Corto)
+            End If
+
+            If column.ColumnName = "Tarifa_Cliente" Then
+                ' The tariff must be 1 or higher.
+                If CustomerRow.Tarifa_Cliente < 1 Then errorMessage = Traducs.Traducs.Traduc(3666)
+            End If
+        End If
+
+        ' A blank series is allowed and is not looked up; only a nonempty series must exist. The
+        ' test is not trimmed, so a value of spaces is looked up.
+        If column.ColumnName = "Serie_Venta_Tpv" Then
+            If CustomerRow.Serie_Venta_Tpv <> "" Then
+                If (New SeriesChecker).Leer(CustomerRow.Serie_Venta_Tpv) = False Then errorMessage = Traducs.Traducs.Traduc(6486)
+            End If
+        End If
+
+        If column.ColumnName = "Serie_Venta_Tpv2" Then
+            If CustomerRow.Serie_Venta_Tpv2 <> "" Then
+                If (New SeriesChecker).Leer(CustomerRow.Serie_Venta_Tpv2) = False Then errorMessage = Traducs.Traducs.Traduc(6486)
+            End If
+        End If
+
+        If column.ColumnName = "Serie_Venta_Tpv3" Then
+            If CustomerRow.Serie_Venta_Tpv3 <> "" Then
+                If (New SeriesChecker).Leer(CustomerRow.Serie_Venta_Tpv3) = False Then errorMessage = Traducs.Traducs.Traduc(6486)
+            End If
+        End If
+
+        ' A payer code below 1 is replaced with the customer's own code, so the field never stays
+        ' at zero or below after this check. The customer's own code is accepted without a lookup,
+        ' and any other code must be found by Leer.
+        If column.ColumnName = "ClienteDePago_EnTicketsPendientes" Then
+            If CustomerRow.ClienteDePago_EnTicketsPendientes < 1 Then
+                CustomerRow.ClienteDePago_EnTicketsPendientes = CustomerRow.Codigo
+            Else
+                If CustomerRow.ClienteDePago_EnTicketsPendientes <> CustomerRow.Codigo Then
+                    If (New CustomerMaintenance(False, False, False, False, False)).Leer(CustomerRow.ClienteDePago_EnTicketsPendientes) = False Then
+                        errorMessage = Traducs.Traducs.Traduc(6462)
+                    End If
+                End If
+            End If
+        End If
+
+        ' A photo path that is blank after trimming is allowed. Otherwise it must begin with @ or
+        ' #.
+        If column.ColumnName = "Ruta_Foto" Then
+            If CustomerRow.Ruta_Foto.Trim <> "" Then
+                If CustomerRow.Ruta_Foto.StartsWith("@") = False AndAlso CustomerRow.Ruta_Foto.StartsWith("#") = False Then errorMessage = Traducs.Traducs.Traduc(5813)
+            End If
+        End If
+
+        ' When the first entry card changes away from a nonzero previous card and
+        ' pendingEntryCard1 is set, handlers of BeforeChange decide the outcome. allowChange
+        ' starts False, so the new card is kept only if allowChange reads True after the event.
+        ' Otherwise the previous card is written back into the row. When the previous card is 0,
+        ' the change is accepted without the event, and previousEntryCard1 is not updated here.
+        ' Cards 2 to 5 below follow the same steps with their own fields.
+        If column.ColumnName = "Ficha_Entrada1" Then
+            Dim auxValidator As New AuxiliaryValidator
+            If CustomerRow.Ficha_Entrada1 <> previousEntryCard1 Then
+                If previousEntryCard1 <> 0 Then
+                    If pendingEntryCard1 IsNot Nothing Then
+                        Dim allowChange As Boolean
+                        RaiseEvent BeforeChange(allowChange)
+                        If allowChange Then
+                            pendingEntryCard1 = Nothing
+                        Else
+                            CustomerRow.Ficha_Entrada1 = previousEntryCard1
+                        End If
+                    End If
+                    ' After a refusal the row already holds the old card again, so this leaves
+                    ' previousEntryCard1 unchanged. After an accepted change it becomes the new
+                    ' card.
+                    previousEntryCard1 = CustomerRow.Ficha_Entrada1
+                End If
+            End If
+        End If
+
+        If column.ColumnName = "Ficha_Entrada2" Then
+            Dim auxValidator As New AuxiliaryValidator
+            If CustomerRow.Ficha_Entrada2 <> previousEntryCard2 Then
+                If previousEntryCard2 <> 0 Then
+                    If pendingEntryCard2 IsNot Nothing Then
+                        Dim allowChange As Boolean
+                        RaiseEvent BeforeChange(allowChange)
+                        If allowChange Then
+                            pendingEntryCard2 = Nothing
+                        Else
+                            CustomerRow.Ficha_Entrada2 = previousEntryCard2
+                        End If
+                    End If
+                    previousEntryCard2 = CustomerRow.Ficha_Entrada2
+                End If
+            End If
+        End If
+
+        If column.ColumnName = "Ficha_Entrada3" Then
+            Dim auxValidator As New AuxiliaryValidator
+            If CustomerRow.Ficha_Entrada3 <> previousEntryCard3 Then
+                If previousEntryCard3 <> 0 Then
+                    If pendingEntryCard3 IsNot Nothing Then
+                        Dim allowChange As Boolean
+                        RaiseEvent BeforeChange(allowChange)
+                        If allowChange Then
+                            pendingEntryCard3 = Nothing
+                        Else
+                            CustomerRow.Ficha_Entrada3 = previousEntryCard3
+                        End If
+                    End If
+                    previousEntryCard3 = CustomerRow.Ficha_Entrada3
+                End If
+            End If
+        End If
+
+        If column.ColumnName = "Ficha_Entrada4" Then
+            Dim auxValidator As New AuxiliaryValidator
+            If CustomerRow.Ficha_Entrada4 <> previousEntryCard4 Then
+                If previousEntryCard4 <> 0 Then
+                    If pendingEntryCard4 IsNot Nothing Then
+                        Dim allowChange As Boolean
+                        RaiseEvent BeforeChange(allowChange)
+                        If allowChange Then
+                            pendingEntryCard4 = Nothing
+                        Else
+                            CustomerRow.Ficha_Entrada4 = previousEntryCard4
+                        End If
+                    End If
+                    previousEntryCard4 = CustomerRow.Ficha_Entrada4
+                End If
+            End If
+        End If
+
+        If column.ColumnName = "Ficha_Entrada5" Then
+            Dim auxValidator As New AuxiliaryValidator
+            If CustomerRow.Ficha_Entrada5 <> previousEntryCard5 Then
+                If previousEntryCard5 <> 0 Then
+                    If pendingEntryCard5 IsNot Nothing Then
+                        Dim allowChange As Boolean
+                        RaiseEvent BeforeChange(allowChange)
+                        If allowChange Then
+                            pendingEntryCard5 = Nothing
+                        Else
+                            CustomerRow.Ficha_Entrada5 = previousEntryCard5
+                        End If
+                    End If
+                    previousEntryCard5 = CustomerRow.Ficha_Entrada5
+                End If
+            End If
+        End If
+
+        ' Nonzero entry cards must be distinct across the five slots, while any number of zeros
+        ' may repeat. For example, cards 5, 0, 5, 0, 0 raise one error for the second 5 and none
+        ' for the extra zeros. The dictionary key is only a running index; ContainsValue makes it
+        ' act as a set of the values seen so far. Slots for which PuedoValidar returns False are
+        ' left out of the comparison.
+        If column.ColumnName = "Ficha_Entrada1" Or column.ColumnName = "Ficha_Entrada2" Or column.ColumnName = "Ficha_Entrada3" _
+            Or column.ColumnName = "Ficha_Entrada4" Or column.ColumnName = "Ficha_Entrada5" Then
+            Dim pidoValidar As New Dictionary(Of Integer, Decimal)
+            Dim i As Integer = 0
+            For x As Integer = 1 To 5
+                If PuedoValidar(CustomerRow, Traducs.Traducs.Traduc(6464), "Ficha_Entrada" & x) = False Then
+                    Continue For
+                End If
+                ' The column name is built from the loop index, so the five columns must keep the
+                ' names Ficha_Entrada1 to Ficha_Entrada5.
+                Dim va As Decimal = CustomerRow("Ficha_Entrada" & x)
+
+                If Not pidoValidar.ContainsValue(va) Then
+                    pidoValidar.Add(i, va)
+                    i += 1
+                Else
+                    If va <> 0 Then
+                        ActivaError("")
+                    End If
+                End If
+            Next
+        End If
+
+        ' The first value of each reminder pair is limited to 31 and the second to 12. If both are
+        ' 0 the pair is skipped and passes. Once either is above 0, both must be nonzero. For
+        ' example, 15 and 0 fails, while 31 and 2 passes because the day is not checked against
+        ' the month's length.
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6467), "Recordatorio_DiaMes1", "Recordatorio_DiaMes2") = True Then
+            Dim activarError As Boolean = False
+            If CustomerRow.Recordatorio_DiaMes1 > 0 OrElse CustomerRow.Recordatorio_DiaMes2 > 0 Then
+                If CustomerRow.Recordatorio_DiaMes1 > 31 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes2 > 12 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes1 = 0 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes2 = 0 Then
+                    activarError = True
+                End If
+                If activarError Then
+                    ActivaError("")
+                End If
+            End If
+
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6467), "Recordatorio_DiaMes3", "Recordatorio_DiaMes4") = True Then
+            Dim activarError As Boolean = False
+            If CustomerRow.Recordatorio_DiaMes3 > 0 OrElse CustomerRow.Recordatorio_DiaMes4 > 0 Then
+                If CustomerRow.Recordatorio_DiaMes3 > 31 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes4 > 12 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes3 = 0 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes4 = 0 Then
+                    activarError = True
+                End If
+                If activarError Then
+                    ActivaError("")
+                End If
+            End If
+
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6467), "Recordatorio_DiaMes5", "Recordatorio_DiaMes6") = True Then
+            Dim activarError As Boolean = False
+            If CustomerRow.Recordatorio_DiaMes5 > 0 OrElse CustomerRow.Recordatorio_DiaMes6 > 0 Then
+                If CustomerRow.Recordatorio_DiaMes5 > 31 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes6 > 12 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes5 = 0 Then
+                    activarError = True
+                End If
+                If CustomerRow.Recordatorio_DiaMes6 = 0 Then
+                    activarError = True
+                End If
+                If activarError Then
+                    ActivaError("")
+                End If
+            End If
+
+        End If
+
+        ' Only an upper limit of 31 applies, so 0 passes.
+        If column.ColumnName = "Recordatorio_Dia1" Then
+            If CustomerRow.Recordatorio_Dia1 > 0 Then
+                If CustomerRow.Recordatorio_Dia1 > 31 Then
+                    errorMessage = Traducs.Traducs.Traduc(6472)
+                End If
+            End If
+        End If
+
+        If column.ColumnName = "Recordatorio_Dia2" Then
+            If CustomerRow.Recordatorio_Dia2 > 0 Then
+                If CustomerRow.Recordatorio_Dia2 > 31 Then
+                    errorMessage = Traducs.Traducs.Traduc(6472)
+                End If
+            End If
+        End If
+
+        If column.ColumnName = "Recordatorio_Dia3" Then
+            If CustomerRow.Recordatorio_Dia3 > 0 Then
+                If CustomerRow.Recordatorio_Dia3 > 31 Then
+                    errorMessage = Traducs.Traducs.Traduc(6472)
+                End If
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Blank shipping fields are filled from the matching main-address fields, and then the
+    ''' sales-block and holiday date ranges are checked. The minimum date from SqlHelper is treated
+    ''' throughout as not set.
+    ''' </summary>
+    Public Sub ValidateShippingAndHolidayDates(ByRef column As DataColumn, ByRef row As DataRow, ByRef value As Object, ByRef errorMessage As String)
+
+        If column.ColumnName = "Direccion1_Envio" Then
+            If CustomerRow.Direccion1_Envio.Trim = "" Then
+                CustomerRow.Direccion1_Envio = CustomerRow.Direccion
+            End If
+        End If
+
+        If column.ColumnName = "Direccion2_Envio" Then
+            If CustomerRow.Direccion2_Envio.Trim = "" Then
+                CustomerRow.Direccion2_Envio = CustomerRow.Direccion2
+            End If
+        End If
+
+        ' A nonempty postcode that is found overwrites town and province with the stored values,
+        ' even if they were typed by hand. A code that is not found leaves them unchanged. This
+        ' test is not trimmed, so a code made only of spaces is looked up instead of being
+        ' replaced.
+        If column.ColumnName = "Codigo_Postal_Envio" Then
+            If CustomerRow.Codigo_Postal_Envio <> "" Then
+                Dim nomp As New PopulationRecord
+                If nomp.Leer(CustomerRow.Codigo_Postal_Envio) = True Then
+                    CustomerRow.Poblacion_Envio = nomp.Data.Poblacion
+                    CustomerRow.Provincia_Envio = nomp.Data.Provincia
+                End If
+            Else
+                ' Only the postcode is copied here. Town and province fall back to the main
+                ' address through their own blank checks below.
+                CustomerRow.Codigo_Postal_Envio = CustomerRow.Codigo_Postal
+            End If
+        End If
+
+        If column.ColumnName = "Poblacion_Envio" Then
+            If CustomerRow.Poblacion_Envio.Trim = "" Then
+                CustomerRow.Poblacion_Envio = CustomerRow.Poblacion
+            End If
+        End If
+
+        If column.ColumnName = "Provincia_Envio" Then
+            If CustomerRow.Provincia_Envio.Trim = "" Then
+                CustomerRow.Provincia_Envio = CustomerRow.Provincia
+            End If
+        End If
+
+        If column.ColumnName = "EMail_Envio" Then
+            If CustomerRow.EMail_Envio.Trim = "" Then
+                CustomerRow.EMail_Envio = CustomerRow.E_Mail
+            End If
+        End If
+
+        If column.ColumnName = "Telefono1_Envio" Then
+            If CustomerRow.Telefono1_Envio.Trim = "" Then
+                CustomerRow.Telefono1_Envio = CustomerRow.Tel_Fijo
+            End If
+        End If
+
+        If column.ColumnName = "Telefono2_Envio" Then
+            If CustomerRow.Telefono2_Envio.Trim = "" Then
+                CustomerRow.Telefono2_Envio = CustomerRow.Tel_Movil
+            End If
+        End If
+
+        If column.ColumnName = "Fax_Envio" Then
+            If CustomerRow.Fax_Envio.Trim = "" Then
+                CustomerRow.Fax_Envio = CustomerRow.Fax
+            End If
+        End If
+
+        ' These checks apply only while sales are blocked. Both dates must be real, not the
+        ' minimum date, and the end may not precede the start; equal dates pass. Both tests can
+        ' fire for the same row.
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6488), "Bloquear_Ventas", "Fecha_Inicio_Bloqueo", "Fecha_Final_Bloqueo") = True Then
+            If CustomerRow.Bloquear_Ventas = True Then
+                If CustomerRow.Fecha_Final_Bloqueo < CustomerRow.Fecha_Inicio_Bloqueo Then
+                    ActivaError("")
+                End If
+                If CustomerRow.Fecha_Inicio_Bloqueo = CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Bloqueo = CapaUtil.SqlHelper.FechaMinima() Then
+                    ActivaError("")
+                End If
+            End If
+        End If
+
+        ' Either date being set switches on the checks for this holiday period. If a start is
+        ' given with no end, the first test catches it, because the minimum date sorts before any
+        ' real start. The second test catches an end given with no start. Equal start and end
+        ' dates pass.
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6490), "Fecha_Inicio_Vacaciones1", "Fecha_Final_Vacaciones1") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Final_Vacaciones1 < CustomerRow.Fecha_Inicio_Vacaciones1 Then
+                    ActivaError("")
+                End If
+                If CustomerRow.Fecha_Inicio_Vacaciones1 = CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() Then ActivaError("")
+            End If
+
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6492), "Fecha_Inicio_Vacaciones2", "Fecha_Final_Vacaciones2") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Final_Vacaciones2 < CustomerRow.Fecha_Inicio_Vacaciones2 Then
+                    ActivaError("")
+                End If
+                If CustomerRow.Fecha_Inicio_Vacaciones2 = CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() Then ActivaError("")
+            End If
+
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6493), "Fecha_Inicio_Vacaciones3", "Fecha_Final_Vacaciones3") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Final_Vacaciones3 < CustomerRow.Fecha_Inicio_Vacaciones3 Then
+                    ActivaError("")
+                End If
+                If CustomerRow.Fecha_Inicio_Vacaciones3 = CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() Then ActivaError("")
+            End If
+
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6495), "Fecha_Inicio_Vacaciones4", "Fecha_Final_Vacaciones4") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Final_Vacaciones4 < CustomerRow.Fecha_Inicio_Vacaciones4 Then ActivaError("")
+                If CustomerRow.Fecha_Inicio_Vacaciones4 = CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() Then ActivaError("")
+            End If
+        End If
+
+        ' When a holiday period has both dates, its due date and its day count cannot both be
+        ' given. If the period is incomplete, both may be set and this check does not apply.
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6496), "Fecha_Inicio_Vacaciones1", "Fecha_Final_Vacaciones1", "Fecha_Vto_Vacaciones1", "Dias_Vto_Vacaciones1") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones1 > 0 Then ActivaError("")
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6497), "Fecha_Inicio_Vacaciones2", "Fecha_Final_Vacaciones2", "Fecha_Vto_Vacaciones2", "Dias_Vto_Vacaciones2") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones2 > 0 Then ActivaError("")
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6498), "Fecha_Inicio_Vacaciones3", "Fecha_Final_Vacaciones3", "Fecha_Vto_Vacaciones3", "Dias_Vto_Vacaciones3") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones3 > 0 Then ActivaError("")
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6499), "Fecha_Inicio_Vacaciones4", "Fecha_Final_Vacaciones4", "Fecha_Vto_Vacaciones4", "Dias_Vto_Vacaciones4") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones4 > 0 Then ActivaError("")
+        End If
+
+        ' The due date may fall on the last holiday day but not before it. The check runs only
+        ' when start, end and due date are all set. All four periods report the same message.
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6500), "Fecha_Inicio_Vacaciones1", "Fecha_Final_Vacaciones1", "Fecha_Vto_Vacaciones1") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Vto_Vacaciones1 < CustomerRow.Fecha_Final_Vacaciones1 Then ActivaError("")
+            End If
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6500), "Fecha_Inicio_Vacaciones2", "Fecha_Final_Vacaciones2", "Fecha_Vto_Vacaciones2") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Vto_Vacaciones2 < CustomerRow.Fecha_Final_Vacaciones2 Then ActivaError("")
+            End If
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6500), "Fecha_Inicio_Vacaciones3", "Fecha_Final_Vacaciones3", "Fecha_Vto_Vacaciones3") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Vto_Vacaciones3 < CustomerRow.Fecha_Final_Vacaciones3 Then ActivaError("")
+            End If
+        End If
+
+        If PuedoValidar(row, column, Traducs.Traducs.Traduc(6500), "Fecha_Inicio_Vacaciones4", "Fecha_Final_Vacaciones4", "Fecha_Vto_Vacaciones4") = True Then
+            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Vto_Vacaciones4 < CustomerRow.Fecha_Final_Vacaciones4 Then ActivaError("")
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Builds the defaults for a new customer row, then clears fields that belong to modules that
+    ''' are switched off. Order matters because later blocks overwrite earlier ones.
+    ''' Facturar_Desde_Tpv_Que_Hacer starts at 3 and Tpv_QueTarifaAplicar at 1, but both become 0
+    ''' when full management is off. Opcion_Documentos_Tpv is set to 0 there and may then be set to
+    ''' 2 further down. The basic-edition block runs last, so it clears its fields whatever the
+    ''' earlier flags left in them.
+    ''' </summary>
+    Protected Overrides Sub ValoresInicialesCabecera(ByRef row As DataRow)
+
+        defaultsApplied = True
+        CustomerRow.SubTarjeta_Activa = 0
+        CustomerRow.Cliente_Modificado = True
+        CustomerRow.Tpv_QueTarifaAplicar = 1
+        CustomerRow.Facturar_Desde_Tpv_Que_Hacer = 3
+        CustomerRow.Deshabilitar_Sin_Empleado = False
+        CustomerRow.Descuento = 0
+        CustomerRow.Fecha_CaducidadTarjeta = CapaUtil.SqlHelper.FechaMinima()
+        CustomerRow.BloquearCargaTarjetaPrepago_EnVending = False
+        CustomerRow.Terminal_Facturar = 0
+        CustomerRow.Pedir_Cobro_Facturar_Tpv = False
+
+
+        ' With aliases off, the alias and Credito are cleared. With aliases on, Direccion2 and
+        ' Pais are cleared instead.
+        If AppConfiguration.UsesCustomerAlias = False Then
+            CustomerRow._Alias = ""
+            CustomerRow.Credito = False
+        Else
+            CustomerRow.Direccion2 = ""
+            CustomerRow.Pais = ""
+        End If
+
+        If enableEmployeeOptions = False Then
+            CustomerRow.Deshabilitar_Sin_Empleado = False
+        End If
+
+        ' The holiday and block dates reset here are set to the minimum date, which the date
+        ' checks treat as unset, so a row with shipping disabled passes them.
+        If enableShippingData = False Then
+            CustomerRow.Direccion1_Envio = ""
+            CustomerRow.Direccion2_Envio = ""
+            CustomerRow.Codigo_Postal_Envio = ""
+            CustomerRow.Poblacion_Envio = ""
+            CustomerRow.Provincia_Envio = ""
+            CustomerRow.Telefono1_Envio = ""
+            CustomerRow.Telefono2_Envio = ""
+            CustomerRow.Fax_Envio = ""
+            CustomerRow.EMail_Envio = ""
+            CustomerRow.Forma_Envio = ""
+            CustomerRow.Codigo_Agencia_Transporte = 0
+            CustomerRow.Importe_Pendiente_Pedidos = 0
+            CustomerRow.Importe_Pendiente_Albaranes = 0
+            CustomerRow.Importe_Pendiente_Facturas = 0
+            CustomerRow.Total_Credito_Disponible = 0
+            CustomerRow.Bloquear_Si_Credito_Superado = 0
+            CustomerRow.Inicio_Cta_IBAN = ""
+            CustomerRow.Bloquear_Ventas = 0
+            CustomerRow.Motivo_Bloqueo = ""
+            CustomerRow.Fecha_Inicio_Bloqueo = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Final_Bloqueo = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Minimo_A_Facturar = 0
+            CustomerRow.Fecha_Inicio_Vacaciones1 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Inicio_Vacaciones2 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Inicio_Vacaciones3 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Inicio_Vacaciones4 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Final_Vacaciones1 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Final_Vacaciones2 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Final_Vacaciones3 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Final_Vacaciones4 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Vto_Vacaciones1 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Vto_Vacaciones2 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Vto_Vacaciones3 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Vto_Vacaciones4 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Dias_Vto_Vacaciones1 = 0
+            CustomerRow.Dias_Vto_Vacaciones2 = 0
+            CustomerRow.Dias_Vto_Vacaciones3 = 0
+            CustomerRow.Dias_Vto_Vacaciones4 = 0
+            CustomerRow.En_Vacaciones_No_Albaranes = 0
+            CustomerRow.En_Vacaciones_No_Facturas = 0
+            CustomerRow.En_Vacaciones_No_Pedidos = 0
+            CustomerRow.Persona_QueEfectua_BloqueoVentas = ""
+            CustomerRow.UnaFra_Por_Delegacion = 0
+            CustomerRow.UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion = 0
+            CustomerRow.RiesgoEnEmpresaDeCredito = 0
+            CustomerRow.AvisosEnAlbaranes = ""
+        End If
+
+        ' Zeros written here pass the later checks: zero reminder pairs are skipped, and repeated
+        ' zero entry cards are not counted as duplicates.
+        If AppConfiguration.IsCustomerRecordsEnabled = False Then
+            CustomerRow.ClienteDePago_EnTicketsPendientes = 0
+            CustomerRow.Ruta_Foto = ""
+            CustomerRow.Hombre_Mujer = 0
+            CustomerRow.Recordatorio_Fecha1 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Recordatorio_Fecha2 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Recordatorio_Fecha3 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Recordatorio_Descripcion1 = ""
+            CustomerRow.Recordatorio_Descripcion2 = ""
+            CustomerRow.Recordatorio_Descripcion3 = ""
+            CustomerRow.Recordatorio_Dia1 = 0
+            CustomerRow.Recordatorio_Dia2 = 0
+            CustomerRow.Recordatorio_Dia3 = 0
+            CustomerRow.Recordatorio_DescDia1 = ""
+            CustomerRow.Recordatorio_DescDia2 = ""
+            CustomerRow.Recordatorio_DescDia3 = ""
+            CustomerRow.Recordatorio_DiaMes1 = 0
+            CustomerRow.Recordatorio_DiaMes2 = 0
+            CustomerRow.Recordatorio_DiaMes3 = 0
+            CustomerRow.Recordatorio_DiaMes4 = 0
+            CustomerRow.Recordatorio_DiaMes5 = 0
+            CustomerRow.Recordatorio_DiaMes6 = 0
+            CustomerRow.Recordatorio_DescDiaMes1 = ""
+            CustomerRow.Recordatorio_DescDiaMes2 = ""
+            CustomerRow.Recordatorio_DescDiaMes3 = ""
+            CustomerRow.Ficha_Entrada1 = 0
+            CustomerRow.Ficha_Entrada2 = 0
+            CustomerRow.Ficha_Entrada3 = 0
+            CustomerRow.Ficha_Entrada4 = 0
+            CustomerRow.Ficha_Entrada5 = 0
+        End If
+
+        ' Overrides the 3 and 1 set at the top for Facturar_Desde_Tpv_Que_Hacer and
+        ' Tpv_QueTarifaAplicar.
+        If AppConfiguration.IsFullManagementEnabled = False Then
+            CustomerRow.Forma_Pago = 0
+            CustomerRow.Dia_Pago1 = 0
+            CustomerRow.Dia_Pago2 = 0
+            CustomerRow.Albaranes_No_Valorados = False
+            CustomerRow.Facturar_Desde_Tpv_Que_Hacer = 0
+            CustomerRow.Telefono2 = ""
+            CustomerRow.Fax = ""
+            CustomerRow.Web = ""
+            CustomerRow.Retencion = 0
+            CustomerRow.Porcen_Retencion = 0
+            CustomerRow.Num_Copias_Fra = 0
+            CustomerRow.Representante = 0
+            CustomerRow.Porcen_Comision = 0
+            CustomerRow.Zona = 0
+            CustomerRow.Una_Fra_Por_Albaran = 0
+            CustomerRow.Codigo_Iva = 0
+            CustomerRow.Porcen_Retencion_Comercial = 0
+            CustomerRow.Tpv_QueTarifaAplicar = 0
+            CustomerRow.Tipo_Remesa = 0
+            CustomerRow.Tarifa_Cliente = 0
+            CustomerRow.Serie_Venta_Tpv = ""
+            CustomerRow.Serie_Venta_Tpv2 = ""
+            CustomerRow.Serie_Venta_Tpv3 = ""
+            CustomerRow.Opcion_Documentos_Tpv = 0
+        Else
+            ' Aplicar_Tarifa_En_Venta is cleared only when full management is on.
+            CustomerRow.Aplicar_Tarifa_En_Venta = 0
+        End If
+
+        If AppState.GeneralParams.Activar_Trazabilidad = False Then
+            CustomerRow.Responsable_Trazabilidad = ""
+            CustomerRow.Direccion_Trazabilidad = ""
+            CustomerRow.Codigo_Postal_Trazabilidad = ""
+            CustomerRow.Poblacion_Trazabilidad = ""
+            CustomerRow.Telefono1_Trazabilidad = ""
+            CustomerRow.Telefono2_Trazabilidad = ""
+            CustomerRow.EMail_Trazabilidad = ""
+        End If
+
+        If enableEquivalenceSurcharge = False Then
+            CustomerRow.Recargo_Equiv = False
+        End If
+
+        If AppConfiguration.IsPublicRelationsEnabled() = False Then
+            CustomerRow.Relaciones_Publicas = 0
+        End If
+
+        If enableCreditData = False Then
+            CustomerRow.Total_Credito_Pendiente = 0
+            CustomerRow.Imp_Max_Credito = 0
+            CustomerRow.Imp_Pendiente_Cobrar = 0
+            CustomerRow.Imp_Pendiente_Facturar = 0
+            CustomerRow.Importe_Cobrado_Albaranes = 0
+            CustomerRow.Avisar_Credito_Superado = 0
+            CustomerRow.No_Pend_Si_Credito_Superado = 0
+        End If
+
+        If enableBankData = False Then
+            CustomerRow.Cuenta_Corriente = ""
+            CustomerRow.Nombre_Banco = ""
+            CustomerRow.Direccion_Banco = ""
+            CustomerRow.Poblacion_Banco = ""
+            CustomerRow.Telefono_Banco = ""
+            CustomerRow.EMail_Banco = ""
+            CustomerRow.SEPA_BIC = ""
+            CustomerRow.SEPA_Codigo_Mandato = ""
+            CustomerRow.SEPA_Codigo_Pais = ""
+            CustomerRow.SEPA_Comunicar_Ref_Mandato = False
+            CustomerRow.SEPA_Cta_Corriente_Anterior = ""
+            CustomerRow.SEPA_Estado_Recibos = 0
+            CustomerRow.SEPA_Fecha_Mandato = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.SEPA_IBAM_Anterior = ""
+            CustomerRow.SEPA_Notificar_cambio_Banco = 0
+            CustomerRow.SEPA_Notificar_Cambio_Cuenta = 0
+        End If
+
+        If enableInvoiceByEmployee = False Then
+            CustomerRow.Emitir_Fra_Por_Empleado = False
+        End If
+
+
+        If enableTpvOffers = False Then
+            CustomerRow.Aplicar_Ofertas_En_TPV = False
+        End If
+
+        ' This runs after the full-management block, so 2 replaces the 0 written there during
+        ' simplified entry.
+        If AppConfiguration.IsPackageFeatureEnabled OrElse AppConfiguration.IsCustomerRecordsEnabled Then
+
+            If isSimplifiedEntry Then CustomerRow.Opcion_Documentos_Tpv = 2
+        End If
+
+        If AppState.GeneralParams.UnificarClientesSDO = False Then
+            CustomerRow.Codigo_Calle_SDO = 0
+            CustomerRow.Numero_SDO = ""
+            CustomerRow.Codigo_Calle_Envio_SDO = 0
+            CustomerRow.Direccion_Envio_SDO = ""
+            CustomerRow.Numero_Envio_SDO = ""
+            CustomerRow.Codigo_Postal_Envio_SDO = ""
+            CustomerRow.Poblacion_Envio_SDO = ""
+            CustomerRow.Tel_Fijo_Envio_SDO = ""
+            CustomerRow.Tel_Movil_Envio_SDO = ""
+            CustomerRow.Nota_Ultimo_Pedido1_SDO = ""
+            CustomerRow.Nota_Ultimo_Pedido2_SDO = ""
+            CustomerRow.Nota_Ultimo_Pedido3_SDO = ""
+            CustomerRow.Nota_Ultimo_Pedido4_SDO = ""
+        End If
+
+        ' These counters are reset for every new row, whatever the setting of UnificarClientesSDO.
+        CustomerRow.Entrega_Cliente_SDO = 0
+        CustomerRow.Tipo_Ultimo_Consumo_SDO = 0
+        CustomerRow.Numero_Ultimo_Consumo_SDO = 0
+        CustomerRow.Terminal_Ultimo_Consumo_SDO = 0
+        CustomerRow.Serie_Ultimo_Consumo_SDO = ""
+        CustomerRow.Fecha_Ultimo_Consumo_SDO = CapaUtil.SqlHelper.FechaMinima()
+        CustomerRow.Importe_Ultimo_Consumo_SDO = 0
+        CustomerRow.Total_Ventas_Mes_SDO = 0
+        CustomerRow.Numero_Ventas_Mes_SDO = 0
+        CustomerRow.Mes_Ventas_SDO = 0
+        CustomerRow.Total_ventas_Anyo_SDO = 0
+        CustomerRow.Numero_Ventas_Anyo_SDO = 0
+        CustomerRow.Anyo_Ventas_SDO = 0
+        CustomerRow.Total_Ventas_SDO = 0
+        CustomerRow.Numero_Ventas_SDO = 0
+
+        CustomerRow.Codigo_Pulsera = ""
+        CustomerRow.Numero_Identificacion_Local_TarjetasPrepago = ""
+        CustomerRow.CodigoPaisResidencia_Cliente = 0
+
+
+        ' This block runs after the bank, alias and employee blocks, so its fields are cleared
+        ' even when enableBankData or UsesCustomerAlias is True.
+        If AppConfiguration.IsBasicEdition Then
+            CustomerRow._Alias = ""
+            CustomerRow.NoEnviar_Documentacion_Email = False
+            ' In Visual Basic, FechaMinima without parentheses is the same call as FechaMinima().
+            CustomerRow.Fecha_Alta = CapaUtil.SqlHelper.FechaMinima
+            CustomerRow.Fecha_Nacimiento = CapaUtil.SqlHelper.FechaMinima
+            CustomerRow.Enviar_Email_Publicidad = 0
+            CustomerRow.Tipo_Cliente = 0
+            CustomerRow.Numero_Identificacion_Local_TarjetasPrepago = ""
+            CustomerRow.Perfil_Plus = 0
+            CustomerRow.Cliente_Inactivo = 0
+            CustomerRow.Motivo_Cliente_Inactivo = ""
+            CustomerRow.Fecha_CaducidadTarjeta = CapaUtil.SqlHelper.FechaMinima
+
+            CustomerRow.BloquearCargaTarjetaPrepago_EnVending = 0
+
+
+            CustomerRow.Emitir_Fra_Por_Empleado = 0
+
+            CustomerRow.Deshabilitar_Sin_Empleado = 0
+            CustomerRow.Inicio_Cta_IBAN = ""
+            CustomerRow.Cuenta_Corriente = ""
+            CustomerRow.SEPA_IBAM_Anterior = ""
+            CustomerRow.SEPA_Cta_Corriente_Anterior = ""
+            CustomerRow.SEPA_Estado_Recibos = 0
+            CustomerRow.SEPA_Notificar_Cambio_Cuenta = 0
+            CustomerRow.SEPA_BIC = ""
+            CustomerRow.SEPA_Codigo_Pais = ""
+            CustomerRow.SEPA_Notificar_cambio_Banco = 0
+            CustomerRow.SEPA_Codigo_Mandato = ""
+            CustomerRow.SEPA_Fecha_Mandato = CapaUtil.SqlHelper.FechaMinima
+
+            CustomerRow.SEPA_Comunicar_Ref_Mandato = 0
+
+            CustomerRow.Nombre_Banco = ""
+            CustomerRow.Direccion_Banco = ""
+            CustomerRow.Poblacion_Banco = ""
+
+            CustomerRow.Telefono_Banco = ""
+            CustomerRow.EMail_Banco = ""
+        End If
+
+
+    End Sub
+
+End Class

@@ -1,0 +1,1729 @@
+Imports CapaDatos
+Imports CapaUtil
+Imports CapaUtil.zDecimales
+Imports ControlFiscal
+Imports Traducs
+Imports CapaDatosProcesos.Tpv.Cobros
+
+Partial Public Class DocumentoVenta
+    Inherits zMantenimiento
+    Implements IDocumentoFiscalNativo
+
+#Region "Asignasr los valores iniciales de la tabla"
+    ''' <summary>
+    ''' Gives every header field a defined value before use. Dates start at SqlHelper.FechaMinima,
+    ''' GUIDs at zGUID.VALOR_NULO, text at "" and flags at False. The exceptions are IVA_Incluido =
+    ''' True and Turno = 1. A column added to the header needs a default here as well.
+    ''' </summary>
+    Protected Overrides Sub ValoresInicialesCabecera(ByRef Registro As DataRow)
+        Cabecera.Tipo = 0
+        Cabecera.Numero = 0
+        Cabecera.Terminal = 0
+        Cabecera.Fecha = SqlHelper.FechaMinima
+
+        Cabecera.Numero_Documento = ""
+
+        Cabecera.Codigo_Cliente = 0
+        Cabecera.Codigo_Cliente_Jalterix = 0
+        Cabecera.Nombre_Cliente = ""
+        Cabecera.Nombre_Fiscal_Largo = ""
+        Cabecera.Codigo_Calle_Cliente = 0
+        Cabecera.Direccion_Cliente = ""
+        Cabecera.Numero_Puerta_Cliente = ""
+        Cabecera.Codigo_Zona = 0
+        Cabecera.CP_Cliente = ""
+        Cabecera.Poblacion_Cliente = ""
+        Cabecera.Tel_Fijo_Envio = ""
+        Cabecera.Tel_Movil_Envio = ""
+        Cabecera.CIF_Cliente = ""
+        Cabecera.TipoDocumento_Cliente = 0 ' tipo de doc del Cliente para nuevo sii 2017
+        Cabecera.PaisResidencia_Cliente = 0 'Residente en España 2017
+        Cabecera.Email_Cliente = ""
+        Cabecera.Provincia_Cliente = ""
+        Cabecera.Pais_Cliente = ""
+        Cabecera.SubCliente = 0
+        Cabecera.Nombre_SubCliente = ""
+        Cabecera.Codigo_Cliente_Pago = 0
+
+        Cabecera.Total_Lineas = 0
+        Cabecera.Recargo_Pct = 0
+        Cabecera.Recargo_Base = 0
+        Cabecera.Recargo_Importe = 0
+        Cabecera.Dto_Pct = 0
+        Cabecera.Dto_Base = 0
+        Cabecera.Dto_Importe = 0
+
+        Cabecera.Codigo_IVA1 = 0
+        Cabecera.Codigo_IVA2 = 0
+        Cabecera.Codigo_IVA3 = 0
+        Cabecera.Codigo_IVA4 = 0
+        Cabecera.Codigo_IVA5 = 0
+        Cabecera.IVA1 = 0
+        Cabecera.IVA2 = 0
+        Cabecera.IVA3 = 0
+        Cabecera.IVA4 = 0
+        Cabecera.IVA5 = 0
+        Cabecera.Base1 = 0
+        Cabecera.Base2 = 0
+        Cabecera.Base3 = 0
+        Cabecera.Base4 = 0
+        Cabecera.Base5 = 0
+        Cabecera.Importe_IVA1 = 0
+        Cabecera.Importe_IVA2 = 0
+        Cabecera.Importe_IVA3 = 0
+        Cabecera.Importe_IVA4 = 0
+        Cabecera.Importe_IVA5 = 0
+
+        Cabecera.Total_Documento = 0
+        Cabecera.Propina = 0
+        Cabecera.Total_Con_Propina = 0
+        Cabecera.IVA_Incluido = True
+        Cabecera.Turno = 1
+        Cabecera.Hora_Apertura = SqlHelper.FechaMinima
+        Cabecera.Hora_Cierre = SqlHelper.FechaMinima
+        Cabecera.Empleado_Apertura = 0
+        Cabecera.Empleado_Cierre = 0
+        Cabecera.Origen_Comanda = 0
+        Cabecera.Repartidor = 0
+        Cabecera.Hora_Salida_Repartidor = SqlHelper.FechaMinima
+        Cabecera.Hora_Llegada_Repartidor = SqlHelper.FechaMinima
+        Cabecera.Num_Comanda_SD = 0
+        Cabecera.Num_Impresiones = 0
+        Cabecera.Salon = 0
+        Cabecera.Mesa = 0
+        Cabecera.Ticket_Aparcado = 0
+        Cabecera.Taburete = 0
+        Cabecera.Comensales = 0
+        Cabecera.Num_Habitacion_Hotel = ""
+        Cabecera.Importe_Entregado = 0
+        Cabecera.Cambio = 0
+        Cabecera.Pendiente = False
+        Cabecera.Numero_Articulos = 0
+        Cabecera.Total_Puntos = 0
+        Cabecera.Total_Puntos_Regalo = 0
+        Cabecera.Importe_Pago_Puntos = 0
+        Cabecera.Puntos_Acumulados = 0
+        Cabecera.Num_Comanda_Cocina = 0
+        Cabecera.Abonado = False
+        Cabecera.Facturado = False
+        Cabecera.Num_Documento_Facturado = 0
+        Cabecera.TPV_Documento_Facturado = 0
+        Cabecera.Fecha_Documento_Facturado = SqlHelper.FechaMinima
+        Cabecera.Rectificada = False
+        Cabecera.Tipo_Fra_Rectificada = 0
+        Cabecera.Numero_Fra_Rectificada = 0
+        Cabecera.Fecha_Fra_Rectificada = SqlHelper.FechaMinima
+        Cabecera.Fra_Rectificada = ""
+        Cabecera.Personal = False
+        Cabecera.Regalo = False
+        Cabecera.Tipo_Vip = 0
+        Cabecera.Nota_Cabecera1 = ""
+        Cabecera.Nota_Cabecera2 = ""
+        Cabecera.Nota_Cabecera3 = ""
+        Cabecera.Servicio_Domicilio = False
+        Cabecera.Slip = False
+        Cabecera.Saldo_Tarjeta = 0
+        Cabecera.Motivo_Abono = ""
+        Cabecera.Cerrado_Desde_Handy = False
+        Cabecera.Total_PMC = 0
+        Cabecera.Total_UPC = 0
+        Cabecera.Referencia_Visa = ""
+        Cabecera.DevoluIVA = False
+        Cabecera.DevoluIVA_Id = ""
+        Cabecera.DevoluIVA_Emitido = False
+
+        Cabecera.CadenaBalanzaRENVEREL = ""
+        Cabecera.Inet_Ticket = 0
+        Cabecera.Inet_Clave = ""
+        Cabecera.Inet_Minutos = 0
+        Cabecera.Inet_Usuario = ""
+
+        Cabecera.GUID_Cabecera = zGUID.VALOR_NULO
+        Cabecera.GUID_Descuento = zGUID.VALOR_NULO
+        Cabecera.GUID_Recargo = zGUID.VALOR_NULO
+        Cabecera.GUID_Localizador = ""
+        Cabecera.CRC = 0
+        Cabecera.SuTurno = 0
+        Cabecera.Jalsavelnda = False
+        Cabecera.NMT_Usuario = ""
+
+        Cabecera.Total_Documento_Divisas_Gibraltar = 0
+        Cabecera.Total_Entregado_Divisas_Gibraltar = 0
+        Cabecera.Cambio_Divisas_Gibraltar = 0
+
+        Cabecera.Weblink = False
+        Cabecera.Fecha_Sistema = SqlHelper.FechaMinima
+
+        Cabecera.NumImpresiones_Comprobante = 0
+        Cabecera.CodigoRecever = ""
+
+        Cabecera.IdWeblink = 0
+        Cabecera.IdMarketplace = ""
+
+        Cabecera.Market = 0
+        Cabecera.MarketName = ""
+
+        Cabecera.ControlFiscalIdentificativo = ""
+        Cabecera.ControlFiscalIdentificativo1 = ""
+        Cabecera.ControlFiscalIdentificativo2 = ""
+        Cabecera.ControlFiscalQR = ""
+        Cabecera.DocumentoEnviado_WebLink = False
+        Cabecera.Comanda_Weblink = 0
+        Cabecera.QrRecever = ""
+        Cabecera.CodigoInformativo = ""
+        Cabecera.AbonoPorTraspasoHotel = False
+        Cabecera.Serie_Documento_Abonado = ""
+        Cabecera.Numero_Documento_Abonado = 0
+        Cabecera.Fecha_Documento_Abonado = SqlHelper.FechaMinima
+        Cabecera.Serie_Documento_Abono = ""
+        Cabecera.Numero_Documento_Abono = 0
+        Cabecera.Fecha_Documento_Abono = SqlHelper.FechaMinima
+        Cabecera.FacturacionBloqueada = False
+        Cabecera.LoyaltyClientId = ""
+        Cabecera.LoyaltyDiscountsIds = ""
+        Cabecera.VendedorNIF = ""
+
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' Builds a credit note by copying pAvoid under the new Serie and Numero, negating every
+    ''' amount, and replacing its payments with the negated amounts in Lineas. It returns "" on
+    ''' success, or a translated message when pAvoid is Nothing or has no data.
+    ''' </summary>
+    Public Function GenerarAbonoConPagos(ByVal pAvoid As DocumentoVenta, ByVal Lineas As List(Of PaymentMethodAmount),
+                                     ByVal Serie As String, ByVal Numero As Decimal, ByVal Fecha As Date, ByVal Turno As Integer,
+                                     ByVal Motivo As String, ByVal Empleado As Decimal, ByVal RecTotalSumados As Decimal, ByVal RecImporteSumados As Decimal, ByVal DtoTotalSumados As Decimal) As String
+
+
+        If pAvoid Is Nothing OrElse Not pAvoid.HayDatos() Then
+            Return Traduc(21511)
+        End If
+
+        ' The order matters. Nuevo clears this instance, the copy brings in the source's header
+        ' and line tables, and only then is the key replaced. NumeroDocumento below reads the new
+        ' Serie and Numero.
+        MyBase.Nuevo()
+        zDatos.CopiaMtoParaEditar(Me, pAvoid)
+
+        MyBase.CambiarClavePrincipal(Serie, Numero)
+
+        With Cabecera
+            .Numero_Documento = NumeroDocumento(.Serie, .Numero)
+
+            .Fecha = Fecha
+            .Fecha_Sistema = Date.Today
+            .Turno = Turno
+            .Empleado_Apertura = Empleado
+            .Empleado_Cierre = Empleado
+            ' Every amount changes sign so the credit note cancels the original: Base1 100.00
+            ' becomes -100.00. Comensales and point totals are negated too, while
+            ' Puntos_Acumulados is reset to 0.
+            .Base1 *= -1
+            .Base2 *= -1
+            .Base3 *= -1
+            .Base4 *= -1
+            .Base5 *= -1
+            .Importe_IVA1 *= -1
+            .Importe_IVA2 *= -1
+            .Importe_IVA3 *= -1
+            .Importe_IVA4 *= -1
+            .Importe_IVA5 *= -1
+            .Recargo_Base *= -1
+            .Recargo_Importe *= -1
+            .Dto_Base *= -1
+            .Dto_Importe *= -1
+            .Total_Lineas *= -1
+            .Total_Documento *= -1
+            .Propina *= -1
+            .Total_Con_Propina *= -1
+            .Total_Documento_Divisas_Gibraltar *= -1
+            .Total_Entregado_Divisas_Gibraltar *= -1
+            .Cambio_Divisas_Gibraltar *= -1
+            .Numero_Articulos *= -1
+            .Comensales *= -1
+            .Total_Puntos *= -1
+            .Total_Puntos_Regalo *= -1
+            .Importe_Pago_Puntos *= -1
+            .Puntos_Acumulados = 0
+            .Total_PMC *= -1
+            .Total_UPC *= -1
+            ' The fiscal identifiers and QR are cleared so the credit note does not keep the
+            ' values of the document it reverses.
+            .ControlFiscalIdentificativo = ""
+            .ControlFiscalIdentificativo1 = ""
+            .ControlFiscalIdentificativo2 = ""
+            .ControlFiscalQR = ""
+
+            'Así se queda como que no se ha pagado la comanda
+            ArchivarPagosAbono()
+
+            Dim X As PaymentMethodAmount
+            ' Each payment amount is posted with its sign reversed, keyed by the payment method's
+            ' Codigo. A card payment of 25.00 becomes -25.00. An empty Lineas leaves the credit
+            ' note with no payment rows.
+            For Each X In Lineas
+                Dim Indice As Decimal = X._paymentMethod.Codigo
+                Dim Importe As Decimal = -X._amount
+
+                MovimientoPago(Indice, Importe, .Fecha, .Terminal, False, False, "", EstadosCobros.Realizado, 0, 0, 0, "", TicketStatus.Ninguno)
+            Next
+
+            .Num_Impresiones = 0
+            .Importe_Entregado = 0
+            .Cambio = 0
+
+            Dim Ahora As Date = Date.Now
+            ' Takes the day from Fecha and the time from the current clock. A Fecha on any day at
+            ' 14:05:09 yields that day at 14:05:09. Opening and closing times are the same
+            ' instant.
+            .Hora_Apertura = New DateTime(.Fecha.Year, .Fecha.Month, .Fecha.Day, Ahora.Hour, Ahora.Minute, Ahora.Second)
+            .Hora_Cierre = .Hora_Apertura
+
+            ' Motivo_Abono holds at most 40 characters of the reason.
+            .Motivo_Abono = zRutinas.Left(Motivo, 40)
+            .DevoluIVA_Emitido = False
+
+            ' The GUIDs are set from the source, so the credit note shares its identifiers with
+            ' the document it reverses.
+            .GUID_Cabecera = pAvoid.Cabecera.GUID_Cabecera
+            .GUID_Descuento = pAvoid.Cabecera.GUID_Descuento
+            .GUID_Recargo = pAvoid.Cabecera.GUID_Recargo
+            .GUID_Localizador = pAvoid.Cabecera.GUID_Localizador
+
+            ' These link back to the reversed document. The date stored is its Fecha_Sistema, not
+            ' its Fecha.
+            .Serie_Documento_Abonado = pAvoid.Cabecera.Serie
+            .Numero_Documento_Abonado = pAvoid.Cabecera.Numero
+            .Fecha_Documento_Abonado = pAvoid.Cabecera.Fecha_Sistema
+
+            .Hora_Salida_Repartidor = .Hora_Cierre
+            .Hora_Llegada_Repartidor = .Hora_Salida_Repartidor
+
+            ' Lin(1) to Lin(7) are lines, menus, fast food, supplements, treatments, lots/serials
+            ' and packs. Prices and percentages keep their sign and the quantity carries the
+            ' reversal: 2 × 3.50 = 7.00 becomes -2 × 3.50 = -7.00. Item and discount GUIDs are
+            ' reset so the lines do not reuse the source's.
+            For Each R As DataRow In Lin(1).Select()
+                With DirectCast(R, DsDocumentos.Documentos_LineasRow)
+
+                    .Fecha = Cabecera.Fecha
+                    .Unidades *= -1
+                    .Uds_Proporcion *= -1
+                    .Dto1_Importe *= -1
+                    .Dto2_Importe *= -1
+                    .Suplemento *= -1
+
+                    .Total_Sin_Dto_Linea *= -1
+                    .Total_Linea *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .Total_Con_Rec_Dto_Stock *= -1
+                    .Total_Real_Linea *= -1
+
+                    .Base *= -1
+                    .Importe_IVA *= -1
+
+                    .Total_Base_Comb_Con_Rec_Dto *= -1
+                    .Total_Base_Comb_Con_Rec_Dto_Stock *= -1
+                    .Total_Base_Comb_Real_Linea *= -1
+                    .Total_Aux_Comb_Con_Rec_Dto *= -1
+                    .Total_Aux_Comb_Con_Rec_Dto_Stock *= -1
+                    .Total_Aux_Comb_Real_Linea *= -1
+
+                    .Total_Puntos_Linea *= -1
+                    .Total_Puntos_Regalo *= -1
+
+                    .GUID_Item = zGUID.VALOR_NULO
+                    .GUID_Descuento = zGUID.VALOR_NULO
+
+                End With
+            Next
+
+            For Each R As DataRow In Lin(2).Select()
+                With DirectCast(R, DsDocumentos.Documentos_MenusRow)
+                    .Fecha = Cabecera.Fecha
+                    .Unidades *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                End With
+            Next
+
+            For Each R As DataRow In Lin(3).Select()
+                With DirectCast(R, DsDocumentos.Documentos_FastfoodRow)
+                    .Fecha = Cabecera.Fecha
+                    .Unidades *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                End With
+            Next
+
+            For Each R As DataRow In Lin(4).Select()
+                With DirectCast(R, DsDocumentos.Documentos_SuplementosRow)
+                    .Fecha = Cabecera.Fecha
+                    .Unidades *= -1
+                    .Total_Linea *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .Total_Real_Linea *= -1
+                    .Uds_Proporcion *= -1
+                    .Puntos_Regalo *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                End With
+            Next
+
+            For Each R As DataRow In Lin(5).Select()
+                With DirectCast(R, DsDocumentos.Documentos_TratamientosRow)
+                    .Fecha = Cabecera.Fecha
+                    .Unidades *= -1
+                    .Total_Linea *= -1
+                    .Total_Con_Rec_Dto *= -1
+                End With
+            Next
+
+            For Each R As DataRow In Lin(6).Select()
+                With DirectCast(R, DsDocumentos.Documentos_LotesNSerieRow)
+                    .Fecha = Cabecera.Fecha
+                    .Unidades *= -1
+                End With
+            Next
+
+            For Each R As DataRow In Lin(7).Select()
+                With DirectCast(R, DsDocumentos.Documentos_PacksRow)
+                    .Fecha = Cabecera.Fecha
+                    .Unidades *= -1
+                    .Total_Linea *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                End With
+            Next
+        End With
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Same reversal as GenerarAbonoConPagos, but the source's payments and line dates are kept. It
+    ''' also records the closing amounts, updates the credited document through pAbono, and returns
+    ''' any validation message.
+    ''' </summary>
+    Public Function GenerarAbonoConLineas(ByVal pAbono As DocumentoVenta, ByVal pDocumento As DocumentHeader, ByVal Serie As String, ByVal Numero As Decimal,
+                              ByVal Fecha As Date, ByVal Turno As Integer, ByVal Motivo As String, ByVal Empleado As Decimal, ByVal LaProgramacion As Boolean,
+                              ByVal RecTotalSumados As Decimal, ByVal RecImporteSumados As Decimal, ByVal DtoTotalSumados As Decimal,
+                              ByVal ImporteCierre1 As Decimal, ByVal ImporteCierre2 As Decimal, ByVal ImporteCierre3 As Decimal) As String
+
+
+        If pAbono Is Nothing OrElse Not pAbono.HayDatos() Then
+            Return Traduc(21511)
+        End If
+
+        MyBase.Nuevo()
+        zDatos.CopiaMtoParaEditar(Me, pAbono)
+
+        MyBase.CambiarClavePrincipal(Serie, Numero)
+
+        With Cabecera
+            .Numero_Documento = NumeroDocumento(.Serie, .Numero)
+
+            ' Only the header date changes. Line rows keep the dates copied from pAbono.
+            .Fecha = Fecha
+            .Fecha_Sistema = Date.Today
+            .Turno = Turno
+            .Empleado_Apertura = Empleado
+            .Empleado_Cierre = Empleado
+            .Base1 *= -1
+            .Base2 *= -1
+            .Base3 *= -1
+            .Base4 *= -1
+            .Base5 *= -1
+            .Importe_IVA1 *= -1
+            .Importe_IVA2 *= -1
+            .Importe_IVA3 *= -1
+            .Importe_IVA4 *= -1
+            .Importe_IVA5 *= -1
+            .Recargo_Base *= -1
+            .Recargo_Importe *= -1
+            .Dto_Base *= -1
+            .Dto_Importe *= -1
+            .Total_Lineas *= -1
+            .Total_Documento *= -1
+            .Propina *= -1
+            .Total_Con_Propina *= -1
+            .Total_Documento_Divisas_Gibraltar *= -1
+            .Total_Entregado_Divisas_Gibraltar *= -1
+            .Cambio_Divisas_Gibraltar *= -1
+            .Numero_Articulos *= -1
+            .Comensales *= -1
+            .Total_Puntos *= -1
+            .Total_Puntos_Regalo *= -1
+            .Importe_Pago_Puntos *= -1
+            .Puntos_Acumulados = 0
+            .Total_PMC *= -1
+            .Total_UPC *= -1
+            .Num_Impresiones = 0
+            .Importe_Entregado = 0
+            .Cambio = 0
+
+            Dim Ahora As Date = Date.Now
+            .Hora_Apertura = New DateTime(.Fecha.Year, .Fecha.Month, .Fecha.Day, Ahora.Hour, Ahora.Minute, Ahora.Second)
+            .Hora_Cierre = .Hora_Apertura
+
+            .Motivo_Abono = zRutinas.Left(Motivo, 40)
+
+            .DevoluIVA_Emitido = False
+
+            .GUID_Cabecera = pAbono.Cabecera.GUID_Cabecera
+            .GUID_Descuento = pAbono.Cabecera.GUID_Descuento
+            .GUID_Recargo = pAbono.Cabecera.GUID_Recargo
+            .GUID_Localizador = pAbono.Cabecera.GUID_Localizador
+
+            .Serie_Documento_Abonado = pAbono.Cabecera.Serie
+            .Numero_Documento_Abonado = pAbono.Cabecera.Numero
+            .Fecha_Documento_Abonado = pAbono.Cabecera.Fecha_Sistema
+
+            .ControlFiscalIdentificativo = ""
+            .ControlFiscalIdentificativo1 = ""
+            .ControlFiscalIdentificativo2 = ""
+            .ControlFiscalQR = ""
+
+            For Each R As DataRow In Lin(1).Select()
+                With DirectCast(R, DsDocumentos.Documentos_LineasRow)
+                    .Unidades *= -1
+                    .Uds_Proporcion *= -1
+                    .Dto1_Importe *= -1
+                    .Dto2_Importe *= -1
+                    .Suplemento *= -1
+                    .Total_Sin_Dto_Linea *= -1
+                    .Total_Linea *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .Total_Con_Rec_Dto_Stock *= -1
+                    .Total_Real_Linea *= -1
+                    .Base *= -1
+                    .Importe_IVA *= -1
+                    .Total_Base_Comb_Con_Rec_Dto *= -1
+                    .Total_Base_Comb_Con_Rec_Dto_Stock *= -1
+                    .Total_Base_Comb_Real_Linea *= -1
+                    .Total_Aux_Comb_Con_Rec_Dto *= -1
+                    .Total_Aux_Comb_Con_Rec_Dto_Stock *= -1
+                    .Total_Aux_Comb_Real_Linea *= -1
+                    .Total_Puntos_Linea *= -1
+                    .Total_Puntos_Regalo *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                    .GUID_Descuento = zGUID.VALOR_NULO
+                End With
+            Next
+
+            For Each R As DataRow In Lin(2).Select()
+                With DirectCast(R, DsDocumentos.Documentos_MenusRow)
+                    .Unidades *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                End With
+            Next
+
+            For Each R As DataRow In Lin(3).Select()
+                With DirectCast(R, DsDocumentos.Documentos_FastfoodRow)
+                    .Unidades *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                End With
+            Next
+
+            For Each R As DataRow In Lin(4).Select()
+                With DirectCast(R, DsDocumentos.Documentos_SuplementosRow)
+                    .Unidades *= -1
+                    .Total_Linea *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .Total_Real_Linea *= -1
+                    .Uds_Proporcion *= -1
+                    .Puntos_Regalo *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                End With
+            Next
+
+            For Each R As DataRow In Lin(5).Select()
+                With DirectCast(R, DsDocumentos.Documentos_TratamientosRow)
+                    .Unidades *= -1
+                    .Total_Linea *= -1
+                    .Total_Con_Rec_Dto *= -1
+                End With
+            Next
+
+            For Each R As DataRow In Lin(6).Select()
+                With DirectCast(R, DsDocumentos.Documentos_LotesNSerieRow)
+                    .Unidades *= -1
+                End With
+            Next
+
+            For Each R As DataRow In Lin(7).Select()
+                With DirectCast(R, DsDocumentos.Documentos_PacksRow)
+                    .Unidades *= -1
+                    .Total_Linea *= -1
+                    .Total_Con_Rec_Dto *= -1
+                    .GUID_Item = zGUID.VALOR_NULO
+                End With
+            Next
+
+            ' The closing amounts are recorded and the source document updated before validation.
+            ' A validation message is returned after both have run.
+            CashClosing.RegistrarAbono(Me, ImporteCierre1, ImporteCierre2, ImporteCierre3)
+            pAbono.ActualizarDocumentoAbonado()
+
+            Dim sMensajeError As String
+            sMensajeError = AppSettings.ValidarDocumento(Me, Nothing)
+            If sMensajeError <> "" Then
+                Return sMensajeError
+            End If
+        End With
+
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Builds a new document as a positive copy of pComanda under the new key, linked to both the
+    ''' credited document (pComanda) and the credit note (pAbono). pComanda and pAbono must not be
+    ''' Nothing. Amounts keep their sign and Abonado is reset.
+    ''' </summary>
+    Public Function AsignarAbonoDeDocumento(ByVal pComanda As DocumentoVenta, ByVal pAbono As DocumentoVenta, ByVal Serie As String, ByVal Numero As Decimal,
+                                ByVal Fecha As Date, ByVal Turno As Integer, ByVal Empleado As Decimal,
+                                ByVal pCliente As ClientDbDocument, ByVal pclag As PassThroughClientDocument.DatosClienteDePaso) As String
+
+
+        MyBase.Nuevo()
+        zDatos.CopiaMtoParaEditar(Me, pComanda)
+
+        MyBase.CambiarClavePrincipal(Serie, Numero)
+
+
+        With Cabecera
+            .Numero_Documento = NumeroDocumento(.Serie, .Numero)
+
+            .Fecha = Fecha
+            .Fecha_Sistema = Date.Today
+
+            .Turno = Turno
+            .Empleado_Apertura = Empleado
+            .Empleado_Cierre = Empleado
+
+            .Num_Impresiones = 0
+            .Abonado = False
+
+            .ControlFiscalIdentificativo = ""
+            .ControlFiscalIdentificativo1 = ""
+            .ControlFiscalIdentificativo2 = ""
+            .ControlFiscalQR = ""
+            Dim Ahora As Date = Date.Now
+            .Hora_Apertura = New DateTime(.Fecha.Year, .Fecha.Month, .Fecha.Day, Ahora.Hour, Ahora.Minute, Ahora.Second)
+            .Hora_Cierre = .Hora_Apertura
+
+            .GUID_Cabecera = pComanda.Cabecera.GUID_Cabecera
+            .GUID_Descuento = pComanda.Cabecera.GUID_Descuento
+            .GUID_Recargo = pComanda.Cabecera.GUID_Recargo
+            .GUID_Localizador = pComanda.Cabecera.GUID_Localizador
+
+            .Serie_Documento_Abonado = pComanda.Cabecera.Serie
+            .Numero_Documento_Abonado = pComanda.Cabecera.Numero
+            .Fecha_Documento_Abonado = pComanda.Cabecera.Fecha_Sistema
+
+            .Serie_Documento_Abono = pAbono.Cabecera.Serie
+            .Numero_Documento_Abono = pAbono.Cabecera.Numero
+            .Fecha_Documento_Abono = pAbono.Cabecera.Fecha_Sistema
+
+            ' The loyalty data and VendedorNIF come from the credit note, not from the copied
+            ' document.
+            .LoyaltyClientId = pAbono.Cabecera.LoyaltyClientId
+            .LoyaltyDiscountsIds = pAbono.Cabecera.LoyaltyDiscountsIds
+
+            .VendedorNIF = pAbono.Cabecera.VendedorNIF
+
+            ' pclag is read whenever pCliente is Nothing, so one of the two must be supplied. Both
+            ' branches reset Codigo_Cliente_Pago and Codigo_Cliente_Jalterix to 0.
+            If Not pCliente Is Nothing Then
+                .Codigo_Cliente = pCliente.BaseAmount
+                .Nombre_Cliente = pCliente.CustomerCode
+                .Nombre_Fiscal_Largo = pCliente.CustomerName
+                .Direccion_Cliente = pCliente.CustomerAddress
+                .CP_Cliente = pCliente.CustomerCity
+                .Poblacion_Cliente = pCliente.CustomerTaxId
+                .CIF_Cliente = pCliente.PaymentMethod
+                .TipoDocumento_Cliente = pCliente.DiscountRate
+                .PaisResidencia_Cliente = pCliente.PaymentTermDays
+                .Tel_Fijo_Envio = pCliente.SeriesCode
+                .Tel_Movil_Envio = pCliente.DocumentNumber
+                .Email_Cliente = pCliente.OperatorCode
+                .Provincia_Cliente = pCliente.CustomerPhone
+                .Pais_Cliente = pCliente.CustomerEmail
+                .Codigo_Cliente_Pago = 0
+                .Codigo_Cliente_Jalterix = 0
+                .SubCliente = pCliente.AdjustedAmount
+                .Nombre_SubCliente = pCliente.AdjustmentReason
+            Else
+                .Codigo_Cliente = pclag.Codigo
+                .Nombre_Cliente = pclag.Nombre
+                .Nombre_Fiscal_Largo = pclag.NombreFiscalLargo
+                .Direccion_Cliente = pclag.Direccion
+                .CP_Cliente = pclag.CodigoPostal
+                .Poblacion_Cliente = pclag.Poblacion
+                .CIF_Cliente = pclag.CIF
+                .TipoDocumento_Cliente = pclag.TipoDocumento
+                .PaisResidencia_Cliente = pclag.PaisResidencia
+                .Tel_Fijo_Envio = ""
+                .Tel_Movil_Envio = ""
+                .Email_Cliente = ""
+                .Provincia_Cliente = ""
+                .Pais_Cliente = ""
+                .Codigo_Cliente_Pago = 0
+                .Codigo_Cliente_Jalterix = 0
+                .SubCliente = 0
+                .Nombre_SubCliente = ""
+            End If
+
+            ' Línea de documentos
+            For Each R As DataRow In Lin(1).Select()
+                ' Every sub-table row and every payment takes the new header date, so the copy is
+                ' dated as a whole.
+                With DirectCast(R, DsDocumentos.Documentos_LineasRow)
+                    .Fecha = Cabecera.Fecha
+                End With
+            Next
+
+            For Each R As DataRow In Lin(2).Select()
+                With DirectCast(R, DsDocumentos.Documentos_MenusRow)
+                    .Fecha = Cabecera.Fecha
+                End With
+            Next
+
+            For Each R As DataRow In Lin(3).Select()
+                With DirectCast(R, DsDocumentos.Documentos_FastfoodRow)
+                    .Fecha = Cabecera.Fecha
+                End With
+            Next
+
+            For Each R As DataRow In Lin(4).Select()
+                With DirectCast(R, DsDocumentos.Documentos_SuplementosRow)
+                    .Fecha = Cabecera.Fecha
+                End With
+            Next
+
+            For Each R As DataRow In Lin(5).Select()
+                With DirectCast(R, DsDocumentos.Documentos_TratamientosRow)
+                    .Fecha = Cabecera.Fecha
+                End With
+            Next
+
+            For Each R As DataRow In Lin(6).Select()
+                With DirectCast(R, DsDocumentos.Documentos_LotesNSerieRow)
+                    .Fecha = Cabecera.Fecha
+                End With
+            Next
+
+            For Each R As DataRow In Lin(7).Select()
+                With DirectCast(R, DsDocumentos.Documentos_PacksRow)
+                    .Fecha = Cabecera.Fecha
+
+                End With
+            Next
+
+            For Each R As DataRow In Lin(8).Select()
+                With DirectCast(R, DsDocumentos.Documentos_PagosRow)
+                    .Fecha_Pago = Cabecera.Fecha
+                End With
+            Next
+
+            ' A non-empty message means validation failed. The document has been built in memory
+            ' either way.
+            Dim SsMensajeError As String = AppSettings.ValidarDocumento(Me, Nothing)
+            If SsMensajeError <> "" Then
+                Return SsMensajeError
+            End If
+
+        End With
+
+        Return ""
+    End Function
+
+
+    ''' <summary>
+    ''' Fills this document from Comanda and pDocumento: header, customer, payments, lines with all
+    ''' their sub-rows, then header discount and surcharge, and price checks last.
+    ''' </summary>
+    Public Sub CargarDesdeComandas(ByVal pDocumento As DocumentHeader, ByVal Terminal As Decimal,
+                              ByVal Serie As String, ByVal Numero As Decimal,
+                              ByVal Fecha As Date, ByVal Turno As Integer,
+                              ByVal Cerrado_Desde_Handy As Boolean, ByVal Empleado As Decimal)
+
+        Cabecera.Tipo = CInt(pDocumento.DocumentType)
+        Cabecera.Numero = Numero
+        Cabecera.Terminal = Terminal
+        Cabecera.Fecha = Fecha
+        Cabecera.Fecha_Sistema = Date.Today
+        Cabecera.Serie = Serie
+
+        ' With Numero = 0 no document number is built and Numero_Documento holds the text from
+        ' Traduc(7150).
+        If Numero <> 0 Then
+            Cabecera.Numero_Documento = NumeroDocumento(Cabecera.Serie, Cabecera.Numero)
+        Else
+            Cabecera.Numero_Documento = Traduc(7150)
+        End If
+
+        Cabecera.Nombre_Cliente = Comanda.Cabecera.Nombre_Cliente
+        Cabecera.Nombre_Fiscal_Largo = Comanda.Cabecera.Nombre_Fiscal_Largo
+        Cabecera.Codigo_Calle_Cliente = Comanda.Cabecera.Codigo_Calle_Entrega
+        Cabecera.Direccion_Cliente = Comanda.Cabecera.Direccion_Entrega
+        Cabecera.Numero_Puerta_Cliente = Comanda.Cabecera.Numero_Puerta_Entrega
+        Cabecera.CP_Cliente = Comanda.Cabecera.CP_Cliente
+        Cabecera.Poblacion_Cliente = Comanda.Cabecera.Poblacion_Cliente
+        Cabecera.Provincia_Cliente = Comanda.Cabecera.Provincia_Cliente
+        Cabecera.Pais_Cliente = Comanda.Cabecera.Pais_Cliente
+        Cabecera.Tel_Fijo_Envio = Comanda.Cabecera.Tel_Fijo_Cliente
+        Cabecera.Tel_Movil_Envio = Comanda.Cabecera.Tel_Movil_Cliente
+        Cabecera.Email_Cliente = Comanda.Cabecera.Email_Cliente
+        Cabecera.CIF_Cliente = Comanda.Cabecera.CIF_Cliente
+        Cabecera.TipoDocumento_Cliente = Comanda.Cabecera.TipoDocumento_Cliente
+        Cabecera.PaisResidencia_Cliente = Comanda.Cabecera.PaisResidencia_Cliente
+        Cabecera.Codigo_Zona = Comanda.Cabecera.Codigo_Zona
+        Cabecera.SubCliente = Comanda.Cabecera.SubCliente
+        Cabecera.Nombre_SubCliente = Comanda.Cabecera.Nombre_SubCliente
+        Cabecera.Codigo_Cliente_Pago = Comanda.Cabecera.Codigo_Cliente_Pago
+        Cabecera.Codigo_Cliente_Jalterix = Comanda.Cabecera.Codigo_Cliente_Jalterix
+
+        ' For an order of Tipo 2 the customer code comes from Codigo_Cliente_SD. The same Tipo
+        ' sets Servicio_Domicilio and Num_Comanda_SD below.
+        If Comanda.Cabecera.Tipo <> 2 Then
+            Cabecera.Codigo_Cliente = Comanda.Cabecera.Codigo_Cliente
+        Else
+            Cabecera.Codigo_Cliente = Comanda.Cabecera.Codigo_Cliente_SD
+        End If
+
+        ' A customer code of -1 is stored as 0.
+        If Cabecera.Codigo_Cliente = -1 Then Cabecera.Codigo_Cliente = 0
+
+        'Si llega un nuevo cliente, se actualiza la info
+        If DatosCliente.HasCustomer Then
+            Cabecera.Nombre_Cliente = DatosCliente.CustomerCode
+            Cabecera.Nombre_Fiscal_Largo = DatosCliente.CustomerName
+            Cabecera.Direccion_Cliente = DatosCliente.CustomerAddress
+            Cabecera.CP_Cliente = DatosCliente.CustomerCity
+            Cabecera.Poblacion_Cliente = DatosCliente.CustomerTaxId
+            Cabecera.CIF_Cliente = DatosCliente.PaymentMethod
+            Cabecera.TipoDocumento_Cliente = DatosCliente.DiscountRate
+            Cabecera.PaisResidencia_Cliente = DatosCliente.PaymentTermDays
+        End If
+
+        ' An empty or Nothing PrintFooterText leaves DevoluIVA off. Otherwise that text becomes
+        ' DevoluIVA_Id.
+        If String.IsNullOrEmpty(pDocumento.PrintFooterText) Then
+            Cabecera.DevoluIVA = False
+            Cabecera.DevoluIVA_Id = ""
+        Else
+            Cabecera.DevoluIVA = True
+            Cabecera.DevoluIVA_Id = pDocumento.PrintFooterText
+        End If
+        Cabecera.DevoluIVA_Emitido = False
+
+        Cabecera.Turno = Turno
+        Cabecera.Hora_Apertura = Comanda.Cabecera.Hora_Apertura
+        Dim Ahora As Date = Date.Now
+        ' Opening time is kept from the order. Closing time takes the document day with the
+        ' current clock time.
+        Cabecera.Hora_Cierre = New DateTime(Cabecera.Fecha.Year, Cabecera.Fecha.Month, Cabecera.Fecha.Day, Ahora.Hour, Ahora.Minute, Ahora.Second)
+
+        Cabecera.Empleado_Apertura = Comanda.Cabecera.Empleado_Apertura
+        Cabecera.Empleado_Cierre = Empleado
+
+        Cabecera.Origen_Comanda = Comanda.Cabecera.Tipo
+        Cabecera.Repartidor = Comanda.Cabecera.Repartidor
+
+        Cabecera.Hora_Salida_Repartidor = Cabecera.Hora_Cierre
+        Cabecera.Hora_Llegada_Repartidor = SqlHelper.FechaMinima
+        If Comanda.Cabecera.Tipo = 2 Then
+            Cabecera.Num_Comanda_SD = Comanda.Cabecera.Numero_Referencia
+        Else
+            Cabecera.Num_Comanda_SD = 0
+        End If
+
+        Cabecera.Num_Impresiones = 0
+        Cabecera.Salon = Comanda.Cabecera.Salon_Barra
+        Cabecera.Mesa = Comanda.Cabecera.Mesa
+        Cabecera.Ticket_Aparcado = Comanda.Cabecera.Numero_Ticket_Aparcado
+        Cabecera.Taburete = Comanda.Cabecera.Taburete
+        Cabecera.Comensales = Comanda.Cabecera.Comensales
+        Cabecera.Num_Habitacion_Hotel = If(pDocumento.PrintTitle, "")
+
+        ' Necesitamos dos variables acumulativas para actualizar posteriormente el campo de Comandas_Lineas.PMC y Comandas_Lineas.UPC,
+        ' ya que los importes de Ultimo_Precio_Compra y Costo medio incluyen el incremento de costes del Suplemento
+
+        Dim Sup_Necesario_PMC As Decimal
+        Dim Sup_Necesario_UPC As Decimal
+
+        ' If the order has any payment rows, only those with Estado = 0 are copied, and
+        ' pDocumento.Lines is then ignored. An order whose payment rows all have another Estado
+        ' therefore produces a document with no payments at all.
+        If Comanda.Lin(9).Select().Length > 0 Then
+            For Each D As DataRow In Comanda.Lin(9).Select(String.Format("Estado = {0}", 0))
+                Dim PCom As DsComandas.Comandas_PagosRow = DirectCast(D, DsComandas.Comandas_PagosRow)
+                Dim PagoDoc As DsDocumentos.Documentos_PagosRow = DirectCast(Lin(8).NewRow, DsDocumentos.Documentos_PagosRow)
+                With PagoDoc
+                    .Linea = MyBase.Lineas_MaximoValorEntero(8) + 1
+                    .Forma_Pago = PCom.Forma_Pago_Destino
+                    .Importe_Pago = PCom.Importe
+                    .Fecha_Pago = Cabecera.Fecha
+                    .TPV_Pago = Cabecera.Terminal
+                    .Pago_Aplazado = False
+                    .Cobro_De_Remesa_Pago = False
+                    .IdPago = PCom.IdPago
+                    .Estado = PCom.Estado
+                    .Empleado = PCom.Empleado
+                    .Entregado = PCom.Entregado
+                    .Cambio = PCom.Cambio
+                    .MetaInfo = PCom.MetaInfo
+                    .Origen = PCom.Origen
+                    .Devolucion = PCom.Devolucion
+                End With
+                Lin(8).Rows.Add(PagoDoc)
+            Next
+        Else
+            ' Only used when the order has no payment rows. Unlike the credit note, which posts
+            ' against _paymentMethod.Codigo, this branch posts against FormaPago_Destino and keeps
+            ' the amount's sign.
+            For Each Pago As PaymentMethodAmount In pDocumento?.Lines
+                MovimientoPago(Pago._paymentMethod.FormaPago_Destino, Pago._amount, Cabecera.Fecha, Cabecera.Terminal, False, False, "", EstadosCobros.Realizado, 0, 0, 0, "", TicketStatus.Ninguno)
+            Next
+        End If
+
+        ' This must run after the payments are loaded, since it searches Lin(8) for the configured
+        ' payment method.
+        If AppConfig.PagarATodosLosClientes.Activo Then
+            If Lin(8).Select(String.Format("Forma_Pago = {0}", AppConfig.PagarATodosLosClientes.FormaPago)).Any Then
+                If Cabecera.Tipo = 1 OrElse Cabecera.Tipo = 6 Then
+                    'Si solo se paga comanda y la cuenta contiene el importe excluyente pagado
+                    'El empleado es el mismo que paga y provoca el cierre
+                    Cabecera.Empleado_Cierre = Cabecera.Empleado_Apertura
+                End If
+            End If
+        End If
+
+        Cabecera.Importe_Entregado = pDocumento.TipAmount
+        Cabecera.Cambio = pDocumento.ChangeAmount
+        Cabecera.Total_Entregado_Divisas_Gibraltar = pDocumento.ServiceCharge
+        Cabecera.Cambio_Divisas_Gibraltar = pDocumento.RoundingAmount
+        Cabecera.Numero_Articulos = Comanda.Cabecera.Total_Bultos
+        Cabecera.Total_Puntos = Comanda.Cabecera.Puntos_Obtenidos
+        Cabecera.Total_Puntos_Regalo = Comanda.Cabecera.Puntos_Regalo
+        Cabecera.Importe_Pago_Puntos = pDocumento.SurchargeAmount
+        Cabecera.Puntos_Acumulados = 0
+        Cabecera.Num_Comanda_Cocina = Comanda.Cabecera.Num_Comanda_Cocina
+
+        Cabecera.Abonado = False
+
+        Cabecera.Facturado = False
+        Cabecera.Num_Documento_Facturado = 0
+        Cabecera.TPV_Documento_Facturado = 0
+        Cabecera.Fecha_Documento_Facturado = SqlHelper.FechaMinima
+
+        Cabecera.Rectificada = False
+        Cabecera.Tipo_Fra_Rectificada = 0
+        Cabecera.Numero_Fra_Rectificada = 0
+        Cabecera.Fecha_Fra_Rectificada = SqlHelper.FechaMinima
+        Cabecera.Fra_Rectificada = ""
+
+        Cabecera.Personal = Comanda.Cabecera.Personal
+        Cabecera.Regalo = Comanda.Cabecera.Regalo
+        Cabecera.Tipo_Vip = Comanda.Cabecera.Tipo_Vip
+
+        Cabecera.Nota_Cabecera1 = Comanda.Cabecera.Nota_Cabecera1
+        Cabecera.Nota_Cabecera2 = Comanda.Cabecera.Nota_Cabecera2
+        Cabecera.Nota_Cabecera3 = Comanda.Cabecera.Nota_Cabecera3
+
+        Cabecera.Servicio_Domicilio = (Comanda.Cabecera.Tipo = 2)
+        Cabecera.Slip = False
+        Cabecera.Cerrado_Desde_Handy = Cerrado_Desde_Handy
+
+        Cabecera.Inet_Ticket = Comanda.Cabecera.Inet_Ticket
+        Cabecera.Inet_Clave = Comanda.Cabecera.Inet_Clave
+        Cabecera.Inet_Minutos = Comanda.Cabecera.Inet_Minutos
+        Cabecera.Inet_Usuario = Comanda.Cabecera.Inet_Usuario
+
+        Cabecera.GUID_Cabecera = Comanda.Cabecera.GUID_Cabecera
+        Cabecera.GUID_Descuento = Comanda.Cabecera.GUID_Descuento
+        Cabecera.GUID_Recargo = Comanda.Cabecera.GUID_Recargo
+        Cabecera.GUID_Localizador = Comanda.Cabecera.GUID_Localizador
+
+        Cabecera.SuTurno = Comanda.Cabecera.SuTurno
+
+
+        Cabecera.Jalsavelnda = Comanda.Cabecera.Jalsavelnda
+        Cabecera.NMT_Usuario = If(pDocumento.PrintNote, "")
+
+        Cabecera.Weblink = False
+        Cabecera.NumImpresiones_Comprobante = Comanda.Cabecera.Num_Impresiones
+        Cabecera.CodigoRecever = ""
+        Cabecera.QrRecever = ""
+        Cabecera.IdWeblink = Comanda.Cabecera.IdWeblink
+        Cabecera.IdMarketplace = Comanda.Cabecera.IdMarketplace
+        Cabecera.Market = Comanda.Cabecera.Market
+        Cabecera.MarketName = Comanda.Cabecera.MarketName
+        Cabecera.Comanda_Weblink = Comanda.Cabecera.Weblink
+        Cabecera.CodigoInformativo = Comanda.Cabecera.CodigoInformativo
+        'LoyaltyId y Descuentos
+        Cabecera.LoyaltyClientId = Comanda.Cabecera.LoyaltyClientId
+        Cabecera.LoyaltyDiscountsIds = Comanda.Cabecera.LoyaltyDiscountsIds
+
+        Cabecera.VendedorNIF = "" 'el campo vendedorNIF solo se enviara en el modulo de vendedor.
+
+        Cabecera.ControlFiscalIdentificativo = ""
+        Cabecera.ControlFiscalIdentificativo1 = ""
+        Cabecera.ControlFiscalIdentificativo2 = ""
+        Cabecera.ControlFiscalQR = ""
+
+        Cabecera.IVA_Incluido = Comanda.Cabecera.IVA_Incluido
+
+        ' Each order line creates one document line first. Its sub-rows then point to it through
+        ' Linea_Documentos, or through Linea for lots.
+        For Each C As DataRow In Comanda.Lin(1).Select()
+            Dim LCom As DsComandas.Comandas_LineasRow = DirectCast(C, DsComandas.Comandas_LineasRow)
+
+            Dim CDoc As DsDocumentos.Documentos_LineasRow = DirectCast(Lin(1).NewRow, DsDocumentos.Documentos_LineasRow)
+
+
+            With CDoc
+                .Linea = MyBase.Lineas_MaximoValorEntero(1) + 1
+                .PLU = LCom.PLU
+                ' A blank ticket description falls back to the plain description.
+                Dim vDescripcion As String = LCom.Descripcion_Ticket
+                If vDescripcion.Trim = "" Then vDescripcion = LCom.Descripcion
+                .Descripcion = vDescripcion
+                .Unidades = LCom.Unidades
+                .Precio = LCom.Precio
+
+                .Suplemento = LCom.Suplemento
+                .Total_Sin_Dto_Linea = LCom.Total_Sin_Dto_Linea
+                .Dto1_Pct = LCom.Dto1_Pct
+                .Dto2_Pct = LCom.Dto2_Pct
+                .Dto1_Importe = LCom.Dto1_Importe
+                .Dto2_Importe = LCom.Dto2_Importe
+
+                .Total_Linea = LCom.Total_Linea
+                ' The three totals all start equal to Total_Linea, before the header discount and
+                ' surcharge are applied after the loop.
+                .Total_Con_Rec_Dto = LCom.Total_Linea
+                .Total_Con_Rec_Dto_Stock = LCom.Total_Linea
+                .Total_Real_Linea = LCom.Total_Linea
+
+                'se deja la línea preparada con datos del primer IVA que sea
+                Dim imp As New zClsDinero(CType(5, TipoRedondeo))
+                imp.Asignar(LCom.Total_Linea, LCom.IVA, Cabecera.IVA_Incluido, 0)
+                imp.OrdenarPorIva()
+
+                ' Only the first entry of the breakdown after OrdenarPorIva is stored. With no
+                ' entries, IVA, Base and Importe_IVA keep their row defaults.
+                If imp.NumeroIvas >= 1 Then
+                    .IVA = imp.Desglose(0).Iva
+                    .Base = imp.Desglose(0).ValorBase
+                    .Importe_IVA = imp.Desglose(0).ValorIva
+                End If
+
+                .IVA_Incluido = Cabecera.IVA_Incluido
+                .Codigo_Iva = LCom.Codigo_IVA
+                .Departamento = LCom.Departamento
+                .Departamento_Principal = LCom.Departamento_Principal
+                .Empleado = LCom.Empleado
+                .Turno = Cabecera.Turno
+                .Hora = LCom.Hora
+                .Invitacion = LCom.Invitacion
+                .Motivo_Invitacion = LCom.Motivo_Invitacion
+                .Personal = LCom.Personal
+                .Linea_Pax_Auto = LCom.Linea_Pax_Auto
+                .Regalo = LCom.Regalo
+                .Hora_Feliz = LCom.Hora_Feliz
+                .Precio_Manual = LCom.Precio_Manual
+
+                .Dos_Por_Uno = LCom.Dos_Por_Uno
+
+
+                ' A line is hidden only when No_Imprimir_Ticket_Si_Valor_Cero is set, the price is
+                ' 0 and it is not an invitation.
+                .Imprimir_Linea = (Not LCom.No_Imprimir_Ticket_Si_Valor_Cero) OrElse LCom.Precio <> 0 OrElse LCom.Invitacion
+
+                .Listar_Informes = True
+
+                .Listada_Slip = False
+
+
+                .Precio_Teorico_Venta = LCom.Precio_Teorico_Venta
+
+                ' PLU_Aux_Combinado takes precedence over PLU_Mitad2. The auxiliary price is
+                ' computed after the base price because the base price is passed in.
+                If LCom.PLU_Aux_Combinado > 0 Then
+                    .Tipo_De_Auxiliar = 1
+                    .PLU_Aux_Combinado = LCom.PLU_Aux_Combinado
+                    .Precio_Base_Combinado = FPrecio(SalesTotals.Precio_Base_Combinado(.Precio, LCom.Precio_Teor_Base_Comb, LCom.Precio_Teor_Aux_Comb, False, 0))
+                    .Precio_Aux_Combinado = FPrecio(SalesTotals.Precio_Aux_Combinado(.Precio, LCom.Precio_Teor_Base_Comb, LCom.Precio_Teor_Aux_Comb, True, .Precio_Base_Combinado))
+
+                ElseIf LCom.PLU_Mitad2 > 0 Then
+                    .Tipo_De_Auxiliar = 2
+                    .PLU_Aux_Combinado = LCom.PLU_Mitad2
+                    .Precio_Base_Combinado = FPrecio(SummaryTotals.Precio_Base_Combinado(.Precio, LCom.Precio_Teor_Base_Comb, LCom.Precio_Teor_Aux_Comb, False, 0))
+                    .Precio_Aux_Combinado = FPrecio(SummaryTotals.Precio_Aux_Combinado(.Precio, LCom.Precio_Teor_Base_Comb, LCom.Precio_Teor_Aux_Comb, True, .Precio_Base_Combinado))
+
+                Else
+                    .Tipo_De_Auxiliar = 0
+                    .PLU_Aux_Combinado = 0
+                    .Precio_Base_Combinado = FPrecio(0)
+                    .Precio_Aux_Combinado = FPrecio(0)
+
+                End If
+
+                ' These hold the unit prices of the two parts, not price × units.
+                .Total_Base_Comb_Con_Rec_Dto = .Precio_Base_Combinado
+                .Total_Base_Comb_Con_Rec_Dto_Stock = .Precio_Base_Combinado
+                .Total_Base_Comb_Real_Linea = .Precio_Base_Combinado
+
+                .Total_Aux_Comb_Con_Rec_Dto = .Precio_Aux_Combinado
+                .Total_Aux_Comb_Con_Rec_Dto_Stock = .Precio_Aux_Combinado
+                .Total_Aux_Comb_Real_Linea = .Precio_Aux_Combinado
+
+
+                .Descripcion_Base = LCom.Descripcion_Base
+                .Descripcion_Auxiliar = LCom.Descripcion_Auxiliar
+
+                .Departamento_Aux_Combinado = LCom.Departamento_Aux_Combinado
+                .Departamento_Principal_Aux_Combinado = LCom.Departamento_Principal_Aux_Combinado
+
+                .PMC_Base_Combinado = LCom.PMC_Base_Combinado
+                .UPC_Base_Combinado = LCom.UPC_Base_Combinado
+                .PMC_Aux_Combinado = LCom.PMC_Aux_Combinado
+                .UPC_Aux_Combinado = LCom.UPC_Aux_Combinado
+
+                .Num_Proporcion = LCom.Numero_Proporcion
+                .Uds_Proporcion = LCom.Uds_Proporcion
+                ' A half counts as half a portion: Uds_Proporcion 1 becomes 0.5.
+                If LCom.PLU_Mitad2 > 0 Then .Uds_Proporcion /= 2
+                .PLU_Descontar_Proporcion = LCom.PLU_Descontar_Proporcion
+
+
+
+                ' ------- Calculos ------------------
+                .Tipo_Desglose = LCom.Tipo_Desglose
+                .Mitad_Base_Comun = LCom.Mitad_Base_Comun
+
+                ' ParamPlu
+                .Tipo_Venta1 = LCom.Tipo_Venta1
+                .Tipo_Venta2 = LCom.Tipo_Venta2
+                .Tipo_Venta3 = LCom.Tipo_Venta3
+                .Tipo_Agrupacion_General = LCom.Tipo_Agrupacion_General
+                .Nivel_Impresion = LCom.Nivel_Impresion
+                .Puntos_PLU = LCom.Puntos_PLU
+                .Puntos_Por_x_Importe = LCom.Puntos_Por_x_Importe
+                .Puntos_Regalar_x_Puntos = LCom.Puntos_Regalar_x_Puntos
+                .Total_Puntos_Linea = LCom.Total_Puntos_Linea
+                .Puntos_Regalo = LCom.Puntos_Regalo
+                .Puntos_Regalo_Suplemento = LCom.Puntos_Regalo_Suplemento
+                .Total_Puntos_Regalo = LCom.Total_Puntos_Regalo
+
+                .Tipo_Vip = LCom.Tipo_Vip
+
+                .Servicio_Domicilio = Cabecera.Servicio_Domicilio
+
+                If AppConfiguration.OfertasPorLinea() Then
+                    .Oferta = LCom.Linea_Oferta > 0
+                Else
+                    ' Oferta is True when an offer text is set and the description does not start
+                    ' with it. Substring throws when Descripcion is shorter than the trimmed offer
+                    ' text.
+                    If LCom.TextoOfertaEnDescripcion.Trim <> "" AndAlso LCom.Descripcion.Substring(0, LCom.TextoOfertaEnDescripcion.Trim.Length) <> LCom.TextoOfertaEnDescripcion.Trim Then
+                        .Oferta = True
+                    Else
+                        .Oferta = False
+                    End If
+                End If
+
+                If LCom.Tipo_Oferta_Tda_Aplicada = 2 AndAlso LCom.Tipo_Articulo_Oferta_Tda = 2 Then
+                    .Descrip_Oferta_Tda = LCom.Descrip_Oferta_Tda
+                Else
+                    .Descrip_Oferta_Tda = ""
+                End If
+
+                .Articulo_De_Peso = LCom.Articulo_De_Peso
+                .Tara = LCom.Tara
+                .Tara_Predefinida = LCom.Tara_Predefinida
+
+                'Entradas
+                .RelacionesPublicas = LCom.RelacionesPublicas
+                .Entrada = LCom.Entrada
+                .Consumicion = LCom.Consumicion
+                .Numero_Consumicion = LCom.Numero_Consumicion
+
+                .Tipo_Bono = LCom.Tipo_Bono
+                .Numero_Bono = LCom.Numero_Bono
+
+                .Tipo_Recarga = LCom.Tipo_Recarga
+                .Recarga_HistTerm = LCom.Recarga_HistTerm
+                .Recarga_HistNum = LCom.Recarga_HistNum
+
+                .TyC = LCom.TyC
+                .TyCD1 = LCom.TyCD1
+                .TyCD2 = LCom.TyCD2
+                .TyCD3 = LCom.TyCD3
+
+                .Rebajas = LCom.Rebajas
+                .Temporada = LCom.Temporada
+                .Temporada_Activa = LCom.Temporada_Activa
+
+                .Balanza_Fichero = LCom.Balanza_Fichero
+                .Num_Transaccion_Balanza = LCom.Num_Transaccion_Balanza
+
+                .GUID_Item = LCom.GUID_Item
+                .GUID_Descuento = LCom.GUID_Descuento
+
+
+                .Vending = LCom.Vending
+                .Jalsavelnda = LCom.Jalsavelnda
+                .Peso_Aproximado = LCom.Peso_Aproximado
+                .Weblink = False
+
+                .EmpleadoQueEfectuaLaInvitacion = LCom.EmpleadoQueEfectuaLaInvitacion
+
+                .LoyaltyId = LCom.LoyaltyId
+
+                .ExencionIVA = AppSettings.EsExentoIVA(.Codigo_Iva)
+
+                .Producto_Servicio = LCom.Producto_Servicio
+
+                .RegimenIvaForzado = LCom.RegimenIvaForzado
+
+
+                ' 2 selects the portion's translation before the manual text, 1 the overwritten
+                ' description, 3 a combined item, and 0 the menu text for the language.
+                If LCom.Es_Proporcion Then
+
+                    If Not LCom.Descripcion_Modificada Then
+                        'proporcion y PLU padre, en BDR coge primero el traduc de la proporcion y luego el manual
+                        .Tipo_Opcion_Idioma = 2
+
+                    Else
+                        'proporcion y PLU padre, en BDR coge primero el traduc manual y luego el de la proporcion
+                        .Tipo_Opcion_Idioma = 1   'Se pondrá la descripcion sobrescrita
+                    End If
+                End If
+
+                'Para la parte de cocina: si contiene descripcion modificada la cogerá y se la cargara. En el caso de no estar sobreescrita la descripcion
+                'cogerá la de carta de ese idioma
+
+                If Not LCom.Es_Proporcion Then
+                    ' This tests CDoc.PLU_Aux_Combinado, which also holds PLU_Mitad2 for halves,
+                    ' while the branch below tests LCom.PLU_Aux_Combinado. A half with an
+                    ' unmodified description therefore enters Else but gets neither 3 nor 1, and
+                    ' Tipo_Opcion_Idioma keeps the row's default.
+                    If Not LCom.Descripcion_Modificada AndAlso CDoc.PLU_Aux_Combinado <= 0 Then
+                        .Tipo_Opcion_Idioma = 0
+
+                    Else
+                        If LCom.PLU_Aux_Combinado > 0 Then
+                            .Tipo_Opcion_Idioma = 3
+                        End If
+
+                        If LCom.Descripcion_Modificada Then
+                            .Tipo_Opcion_Idioma = 1   'Se pondrá la descripcion sobrescrita
+                        End If
+                    End If
+                End If
+
+
+            End With 'CDoc
+
+            ' The row is added before its sub-rows so that the next line's
+            ' Lineas_MaximoValorEntero(1) sees it.
+            Lin(1).Rows.Add(CDoc)
+
+
+            ' Order menu rows (Comanda.Lin(3)) become document menus (Lin(2)). Each one also
+            ' collects its supplements into Lin(4) and the supplement cost accumulators.
+            For Each I As DataRow In Comanda.Lin(3).Select("Linea_Comanda = '" & LCom.Linea & "'")
+                Dim MCom As DsComandas.Comandas_MenusRow = DirectCast(I, DsComandas.Comandas_MenusRow)
+                Dim IDoc As DsDocumentos.Documentos_MenusRow = DirectCast(Lin(2).NewRow, DsDocumentos.Documentos_MenusRow)
+
+                With IDoc
+                    .Linea_Documentos = CDoc.Linea
+                    .Linea = MyBase.Lineas_MaximoValorEntero(2) + 1
+
+                    .PLU = MCom.PLU
+                    .Descripcion = MCom.Descripcion
+                    .Unidades = MCom.Unidades
+                    .Total_Con_Rec_Dto = MCom.Precio_Para_Desglose
+                    .Turno = CDoc.Turno
+                    .Personal = CDoc.Personal
+                    .Invitacion = CDoc.Invitacion
+                    .PLU_Principal = CDoc.PLU
+                    .GUID_Item = MCom.GUID_Item
+
+                    .Suplemento = MCom.Suplemento
+                End With
+
+                Lin(2).Rows.Add(IDoc)
+
+                ObtenerSuplementoPorLinea(CDoc, LCom.Linea, IDoc.Linea, MCom.Linea, ModTiposTpv.TiposDesgloseComandas.Desglose_Principal, Sup_Necesario_PMC, Sup_Necesario_UPC)
+            Next
+
+            ' Sorting by Mitad then Linea fixes the order in which fast-food rows receive their
+            ' new numbers.
+            For Each M As DataRow In Comanda.Lin(5).Select("Linea_Comanda = '" & LCom.Linea & "'", "Mitad ASC, Linea ASC")
+                Dim FCom As DsComandas.Comandas_FastfoodRow = DirectCast(M, DsComandas.Comandas_FastfoodRow)
+                Dim MDoc As DsDocumentos.Documentos_FastfoodRow = DirectCast(Lin(3).NewRow, DsDocumentos.Documentos_FastfoodRow)
+
+                With MDoc
+                    .Linea_Documentos = CDoc.Linea
+                    .Linea = MyBase.Lineas_MaximoValorEntero(3) + 1
+
+                    .Mitad = FCom.Mitad
+                    .PLU = FCom.PLU
+                    .Descripcion = FCom.Descripcion
+                    .Unidades = FCom.Unidades
+                    .Es_Fijo = FCom.Es_fijo
+                    .Total_Con_Rec_Dto = FCom.Precio_Para_Desglose
+
+                    .Turno = CDoc.Turno
+
+                    .Personal = CDoc.Personal
+                    .Invitacion = CDoc.Invitacion
+                    .PLU_Principal = CDoc.PLU
+
+                    .PLU_Mitad2 = CDoc.PLU_Aux_Combinado
+                    .Mitad_Base_Comun = CDoc.Mitad_Base_Comun
+                    .Uds_Fastfood = CDoc.Unidades
+
+                    .GUID_Item = FCom.GUID_Item
+                End With
+
+                Lin(3).Rows.Add(MDoc)
+            Next
+
+            ObtenerSuplementoPorLinea(CDoc, LCom.Linea, 0, 0, ModTiposTpv.TiposDesgloseComandas.Desglose_Principal, Sup_Necesario_PMC, Sup_Necesario_UPC)
+
+            For Each S As DataRow In Comanda.Lin(6).Select("Linea_Comanda = '" & LCom.Linea & "'")
+                Dim TCom As DsComandas.Comandas_TratamientosRow = DirectCast(S, DsComandas.Comandas_TratamientosRow)
+                Dim SDoc As DsDocumentos.Documentos_TratamientosRow = DirectCast(Lin(5).NewRow, DsDocumentos.Documentos_TratamientosRow)
+
+                With SDoc
+                    .Linea_Documentos = CDoc.Linea
+                    .Linea = MyBase.Lineas_MaximoValorEntero(5) + 1
+
+                    .PLU = TCom.PLU
+                    .Descripcion = TCom.Descripcion
+                    .Unidades = TCom.Unidades
+                    .Precio = TCom.Precio
+                    .Total_Linea = TCom.Total_Linea
+                    .Total_Con_Rec_Dto = TCom.Precio_Para_Desglose
+
+                    .Turno = CDoc.Turno
+                    .Personal = CDoc.Personal
+                    .Invitacion = CDoc.Invitacion
+
+                    .PLU_Principal = CDoc.PLU
+                End With
+
+                Lin(5).Rows.Add(SDoc)
+            Next
+
+            ' Lots and serials match the order line on Linea and are numbered through Sublinea.
+            For Each L As DataRow In Comanda.Lin(7).Select("Linea = '" & LCom.Linea & "'")
+                Dim LLote As DsComandas.Comandas_LotesNSerieRow = DirectCast(L, DsComandas.Comandas_LotesNSerieRow)
+                Dim LDoc As DsDocumentos.Documentos_LotesNSerieRow = DirectCast(Lin(6).NewRow, DsDocumentos.Documentos_LotesNSerieRow)
+
+                With LDoc
+                    .Linea = CDoc.Linea
+                    .Sublinea = MyBase.Lineas_MaximoValorEntero(6) + 1
+
+                    .PLU = LLote.PLU
+                    .Unidades = LLote.Unidades
+                    .Lote = LLote.Lote
+                    .N_Serie = LLote.N_Serie
+
+                End With
+
+                Lin(6).Rows.Add(LDoc)
+            Next
+
+            ' Packs are numbered in Grupo, then Linea order, and each pack row adds its
+            ' supplements under Desglose_Pack.
+            For Each P As DataRow In Comanda.Lin(8).Select("Linea_Comanda = '" & LCom.Linea & "'", "Grupo ASC, Linea ASC")
+                Dim PCom As DsComandas.Comandas_PacksRow = DirectCast(P, DsComandas.Comandas_PacksRow)
+                Dim PDoc As DsDocumentos.Documentos_PacksRow = DirectCast(Lin(7).NewRow(), DsDocumentos.Documentos_PacksRow)
+
+                With PDoc
+                    .Linea_Documentos = CDoc.Linea
+                    .Linea = MyBase.Lineas_MaximoValorEntero(7) + 1
+                    .Grupo = PCom.Grupo
+                    .PLU = PCom.PLU
+                    .Descripcion = PCom.Descripcion_Ticket
+                    .Unidades = PCom.Unidades
+                    .Precio = PCom.Precio
+                    .Total_Linea = PCom.Total_Linea
+                    .Total_Con_Rec_Dto = PCom.Precio_Para_Desglose
+
+                    .SumarPrecio = PCom.SumarPrecio
+
+                    .Turno = CDoc.Turno
+
+                    .Personal = CDoc.Personal
+                    .Invitacion = CDoc.Invitacion
+
+                    .PLU_Principal = CDoc.PLU
+
+                    .GUID_Item = PCom.GUID_Item
+
+                End With
+                Lin(7).Rows.Add(PDoc)
+                ObtenerSuplementoPorLinea(CDoc, LCom.Linea, PDoc.Linea, PCom.Linea, ModTiposTpv.TiposDesgloseComandas.Desglose_Pack, Sup_Necesario_PMC, Sup_Necesario_UPC)
+            Next
+
+            ' Actualización de los valores PMC y UPC con el incremento de coste debido al Suplemento
+            CDoc.PMC = FPrecioAlmacen((LCom.Unidades * LCom.PMC + Math.Sign(LCom.Unidades) * Sup_Necesario_PMC) / LCom.Unidades)
+            ' The supplement cost raises the unit cost without changing the quantity. For PMC: 2
+            ' units at 1.50 plus 0.40 gives (3.00 + 0.40) / 2 = 1.70. For -2 units, (-3.00 - 0.40)
+            ' / -2 is also 1.70, because Math.Sign keeps the supplement adding cost. A line with
+            ' Unidades = 0 divides by zero and throws here. Sup_Necesario_PMC and
+            ' Sup_Necesario_UPC are declared once before the line loop and are filled by
+            ' ObtenerSuplementoPorLinea.
+            CDoc.UPC = FPrecioAlmacen((LCom.Unidades * LCom.UPC + Math.Sign(LCom.Unidades) * Sup_Necesario_UPC) / LCom.Unidades)
+
+        Next
+
+        ' The header discount and surcharge are copied only after all lines exist.
+        Cabecera.Recargo_Pct = Comanda.Cabecera.Recargo_Pct
+        Cabecera.Recargo_Importe = Comanda.Cabecera.Recargo_Total
+        Cabecera.Dto_Pct = Comanda.Cabecera.Dto_Pct
+        Cabecera.Dto_Importe = Comanda.Cabecera.Dto_Total
+        Cabecera.Propina = Comanda.Cabecera.Propina
+        Cabecera.IVA_Incluido = Comanda.Cabecera.IVA_Incluido
+
+        ' Necesario para mantener la coherencia entre importes DTO y Recargo pactado
+        Deshacer_DtoRecargo_Pct_Pactado_Por_Manual(Comanda.Cabecera.Recargo_De_Pct, Comanda.Cabecera.Dto_De_Pct)
+
+        ' The second-currency total is filled only for a read-only pDocumento. Example: 20.00 with
+        ' SharedAmount 1.15 gives 23.00.
+        If pDocumento.IsReadOnly Then
+            Cabecera.Total_Documento_Divisas_Gibraltar = FPrecioParaTotal(Cabecera.Total_Con_Propina * PosTerminalConfig.SharedAmount)
+        Else
+            Cabecera.Total_Documento_Divisas_Gibraltar = 0
+        End If
+
+        ' Only a positive total above kwLimiteAplazarPagoSinCliente marks the document as pending.
+        ' A negative total never does.
+        If Cabecera.Total_Con_Propina > 0 AndAlso Cabecera.Total_Con_Propina > kwLimiteAplazarPagoSinCliente Then
+            Cabecera.Pendiente = True
+        Else
+            Cabecera.Pendiente = False
+        End If
+
+        ComprobarPrecios()
+    End Sub
+
+    ''' <summary>
+    ''' Builds the dataset for printing. The header and lines are always included. Sub-rows are
+    ''' included when Modo &lt; 3. Print helper rows and payments come from the database.
+    ''' </summary>
+    Private Function ObtenerDatosImpresion(ByVal Formato As String, ByVal Modo As ModoImpresion, ByVal CodBarras As String,
+                                           ByVal CodigosCompuestos As List(Of Decimal), ByVal Copias As Integer, ByVal ConYoin As Boolean,
+                                           ByVal Configuracion As DsImpresionSegundoDocumento.ConfiguracionRow) As DsDocumentos
+
+        Dim Datos As New DsDocumentos
+        Datos.Documentos_Cabecera.Merge(Cab)
+        PrepararLineasImpresion(Datos.Documentos_Lineas, DirectCast(Lin(1), DsDocumentos.Documentos_LineasDataTable), Modo, Formato)
+
+        If Modo < 3 Then
+            ' For Tipo 4 the sub-rows are read from the database through SubLineasAlbaran, and
+            ' then this document's own sub-rows are merged on top.
+            If Cabecera.Tipo = 4 Then
+                Dim TaMenus As New zTableAdapter
+                Dim FiltroAlbaran As String = String.Format("(codNumero = {0}) And (codSerie = {1})", Cabecera.Numero, SqlHelper.Cadena(Cabecera.Serie))
+                Dim DesdeMenus As String = "SubLineasAlbaran INNER JOIN" & vbCrLf &
+                    "                         Documentos_Menus ON SubLineasAlbaran.Serie = Documentos_Menus.Serie And " & vbCrLf &
+                    "                                                SubLineasAlbaran.Numero = Documentos_Menus.Numero And " & vbCrLf &
+                    "                                                SubLineasAlbaran.Linea = Documentos_Menus.Linea_Documentos"
+                TaMenus.Fill(Datos.Documentos_Menus, "Documentos_Menus.*", DesdeMenus, FiltroAlbaran, "", False, True, "")
+
+                Dim TaFastfood As New zTableAdapter
+                Dim DesdeFastfood As String = "SubLineasAlbaran INNER JOIN" & vbCrLf &
+                    "                         Documentos_Fastfood ON SubLineasAlbaran.Serie = Documentos_Fastfood.Serie And " & vbCrLf &
+                    "                                                SubLineasAlbaran.Numero = Documentos_Fastfood.Numero And " & vbCrLf &
+                    "                                                SubLineasAlbaran.Linea = Documentos_Fastfood.Linea_Documentos"
+                TaFastfood.Fill(Datos.Documentos_Fastfood, "Documentos_Fastfood.*", DesdeFastfood, FiltroAlbaran, "", False, True, "")
+
+                Dim TaSuplementos As New zTableAdapter
+                Dim DesdeSuplementos As String = "SubLineasAlbaran INNER JOIN" & vbCrLf &
+                    "                         Documentos_Suplementos ON SubLineasAlbaran.Serie = Documentos_Suplementos.Serie And " & vbCrLf &
+                    "                                                    SubLineasAlbaran.Numero = Documentos_Suplementos.Numero And " & vbCrLf &
+                    "                                                    SubLineasAlbaran.Linea = Documentos_Suplementos.Linea_Documentos"
+                TaSuplementos.Fill(Datos.Documentos_Suplementos, "Documentos_Suplementos.*", DesdeSuplementos, FiltroAlbaran, "", False, True, "")
+
+                Dim TaPacks As New zTableAdapter
+                Dim DesdePacks As String = "SubLineasAlbaran INNER JOIN" & vbCrLf &
+                    "                         Documentos_Packs ON SubLineasAlbaran.Serie = Documentos_Packs.Serie And " & vbCrLf &
+                    "                                            SubLineasAlbaran.Numero = Documentos_Packs.Numero And " & vbCrLf &
+                    "                                            SubLineasAlbaran.Linea = Documentos_Packs.Linea_Documentos"
+                TaPacks.Fill(Datos.Documentos_Packs, "Documentos_Packs.*", DesdePacks, FiltroAlbaran, "", False, True, "")
+            End If
+
+            Datos.Documentos_Menus.Merge(Lin(2))
+            Datos.Documentos_Fastfood.Merge(Lin(3))
+            Datos.Documentos_Suplementos.Merge(Lin(4))
+
+            If AppState.AppSettings.Activar_NumerosDeSerie Or AppState.AppSettings.Activar_Trazabilidad Then
+                For Each R As DataRow In Lin(6).Select()
+                    Dim Lote As DsDocumentos.Documentos_LotesNSerieRow = DirectCast(R, DsDocumentos.Documentos_LotesNSerieRow)
+                    ' A row with an empty N_Serie prints as a lot. Any other row prints as a
+                    ' serial number.
+                    If Lote.N_Serie.Length = 0 Then
+                        Datos.Documentos_LotesImpresionAux.AddDocumentos_LotesImpresionAuxRow(Lote.Serie, Lote.Numero, Lote.Linea, Lote.Sublinea, Lote.Unidades, Lote.Lote)
+                    Else
+                        Datos.Documentos_NSerieImpresionAux.AddDocumentos_NSerieImpresionAuxRow(Lote.Serie, Lote.Numero, Lote.Linea, Lote.Sublinea, Lote.N_Serie)
+                    End If
+                Next
+            End If
+
+            Datos.Documentos_Packs.Merge(Lin(7))
+        End If
+
+        If AppConfiguration.IsPackageFeatureEnabled() Then
+            Dim TaTyC As New zTableAdapter
+            Dim FiltroTyC As String = String.Format("(Numero = {0}) AND (Serie = {1})", Cabecera.Numero, SqlHelper.Cadena(Cabecera.Serie))
+            TaTyC.Fill(Datos.DocLinTyCImpresionAux, "*", "DocLinTyCImpresionAux", FiltroTyC, "", False, True, "")
+            Dim FilasTyC As DsDocumentos.DocLinTyCImpresionAuxRow() = DirectCast(Datos.DocLinTyCImpresionAux.Select(), DsDocumentos.DocLinTyCImpresionAuxRow())
+            If FilasTyC.Length > 0 Then
+                Dim ColumnasLineas(2) As DataColumn
+                ColumnasLineas(0) = Datos.Documentos_Lineas.SerieColumn
+                ColumnasLineas(1) = Datos.Documentos_Lineas.NumeroColumn
+                ColumnasLineas(2) = Datos.Documentos_Lineas.LineaColumn
+                Dim ColumnasTyC(2) As DataColumn
+                ColumnasTyC(0) = Datos.DocLinTyCImpresionAux.SerieColumn
+                ColumnasTyC(1) = Datos.DocLinTyCImpresionAux.NumeroColumn
+                ColumnasTyC(2) = Datos.DocLinTyCImpresionAux.LineaColumn
+                ' Adding the relation creates constraints by default, so every TyC row must match
+                ' a printed line on Serie, Numero and Linea.
+                Datos.Relations.Add(New DataRelation("SublineasTYC", ColumnasLineas, ColumnasTyC))
+                For Each FilaTyC As DsDocumentos.DocLinTyCImpresionAuxRow In FilasTyC
+                    ' The names of inactive definitions are blanked so they do not print.
+                    If Not FilaTyC.Activar_DefinicionTyC_1 Then
+                        FilaTyC.Nombre_DefinicionTyC_1 = ""
+                    End If
+                    If Not FilaTyC.Activar_DefinicionTyC_2 Then
+                        FilaTyC.Nombre_DefinicionTyC_2 = ""
+                    End If
+                    If Not FilaTyC.Activar_DefinicionTyC_3 Then
+                        FilaTyC.Nombre_DefinicionTyC_3 = ""
+                    End If
+                Next
+            End If
+        End If
+
+        Dim TaImpresion As New zTableAdapter
+        TaImpresion.MostrarMensajesError = False
+        Dim Filtro As String = String.Format(" Serie = {0} AND Numero = {1} ", SqlHelper.Cadena(Cabecera.Serie), Cabecera.Numero)
+        TaImpresion.Fill(Datos.DocImpresionAux, "*", "DocImpresionAux", Filtro, "", False, True, "")
+
+        ' Nothing is returned only when there is no print row in the database, none can be
+        ' generated, and the document is empty. In every other case the code below reads Rows(0).
+        If Datos.DocImpresionAux.Rows.Count = 0 AndAlso Not GenerarImpresionAux(Datos.DocImpresionAux) AndAlso EsDocumentoVacio(Datos) Then
+            Return Nothing
+        End If
+
+        CalcularPropinasImpresion(Datos.DocImpresionAux_Propinas)
+        Dim Aux As DsDocumentos.DocImpresionAuxRow = DirectCast(Datos.DocImpresionAux.Rows(0), DsDocumentos.DocImpresionAuxRow)
+        If Cabecera.Comensales > 0 Then
+            ' This adds the cent remainder of the total before dividing among diners. Example:
+            ' 10.00 with 3 diners gives 1000 Mod 3 = 1, Resto 0.01, and 10.01 / 3 per diner, left
+            ' unrounded here. Credit notes carry a negative Comensales and fall to the zero
+            ' branch.
+            Dim Resto As Decimal = ((Cabecera.Total_Con_Propina * 100) Mod Cabecera.Comensales) / 100
+            Aux.Importe_Por_Comensal = (Cabecera.Total_Con_Propina + Resto) / Cabecera.Comensales
+        Else
+            Aux.Importe_Por_Comensal = 0
+        End If
+
+        Aux.UrlAutofactura = String.Empty
+        ' The self-invoice address is built only for documents without a customer code.
+        If Cabecera.Codigo_Cliente = 0 Then
+            Aux.UrlAutofactura = CipherKeys.ObtenerUrlAutofactura(Aux.Serie, CInt(Aux.Numero))
+        End If
+
+        If Cabecera.Codigo_Cliente > 0 Then
+            ' With unified customers the *_SDO note columns are copied into Cliente_SDO_*.
+            ' Otherwise an order of Origen_Comanda 2 copies the other way. Null source values are
+            ' skipped in both cases.
+            If AppState.AppSettings.UnificarClientesSDO Then
+                If Not Aux.IsCliente_Nota_Ultimo_Pedido1_SDONull() Then
+                    Aux.Cliente_SDO_Nota_Ultimo_Pedido1 = Aux.Cliente_Nota_Ultimo_Pedido1_SDO
+                End If
+                If Not Aux.IsCliente_Nota_Ultimo_Pedido2_SDONull() Then
+                    Aux.Cliente_SDO_Nota_Ultimo_Pedido2 = Aux.Cliente_Nota_Ultimo_Pedido2_SDO
+                End If
+                If Not Aux.IsCliente_Nota_Ultimo_Pedido3_SDONull() Then
+                    Aux.Cliente_SDO_Nota_Ultimo_Pedido3 = Aux.Cliente_Nota_Ultimo_Pedido3_SDO
+                End If
+                If Not Aux.IsCliente_Nota_Ultimo_Pedido4_SDONull() Then
+                    Aux.Cliente_SDO_Nota_Ultimo_Pedido4 = Aux.Cliente_Nota_Ultimo_Pedido4_SDO
+                End If
+            ElseIf Cabecera.Origen_Comanda = 2 Then
+                If Not Aux.IsCliente_SDO_Nota_Ultimo_Pedido1Null() Then
+                    Aux.Cliente_Nota_Ultimo_Pedido1_SDO = Aux.Cliente_SDO_Nota_Ultimo_Pedido1
+                End If
+                If Not Aux.IsCliente_SDO_Nota_Ultimo_Pedido2Null() Then
+                    Aux.Cliente_Nota_Ultimo_Pedido2_SDO = Aux.Cliente_SDO_Nota_Ultimo_Pedido2
+                End If
+                If Not Aux.IsCliente_SDO_Nota_Ultimo_Pedido3Null() Then
+                    Aux.Cliente_Nota_Ultimo_Pedido3_SDO = Aux.Cliente_SDO_Nota_Ultimo_Pedido3
+                End If
+                If Not Aux.IsCliente_SDO_Nota_Ultimo_Pedido4Null() Then
+                    Aux.Cliente_Nota_Ultimo_Pedido4_SDO = Aux.Cliente_SDO_Nota_Ultimo_Pedido4
+                End If
+            End If
+        End If
+
+        Aux.Cliente_SDO_Tel_Fijo = Cabecera.Tel_Fijo_Envio
+        Aux.Cliente_SDO_Tel_Movil = Cabecera.Tel_Movil_Envio
+        Aux.Cliente_Tel_Fijo = Cabecera.Tel_Fijo_Envio
+        Aux.Cliente_Tel_Movil = Cabecera.Tel_Movil_Envio
+        Aux.CodBarrasAparcar = CodBarras
+
+        Dim TaPagos As New zTableAdapter
+        TaPagos.MostrarMensajesError = False
+        TaPagos.Fill(Datos.DocPagosImpresionAux, "*", "DocPagosImpresionAux", Filtro, "", False, True, "")
+        ' MostrarMensajesError is off, so a failed read is silent. The payments are then rebuilt
+        ' from the in-memory Lin(8), with method and terminal names looked up for each row.
+        If TaPagos.ErrorCodigo > 0 Then
+            Datos.DocPagosImpresionAux.Clear()
+            For Each R As DataRow In DirectCast(Lin(8), DsDocumentos.Documentos_PagosDataTable).Select()
+                Dim PagoDoc As DsDocumentos.Documentos_PagosRow = DirectCast(R, DsDocumentos.Documentos_PagosRow)
+                Datos.DocPagosImpresionAux.AddDocPagosImpresionAuxRow(PagoDoc.Serie, PagoDoc.Numero, PagoDoc.Linea, PagoDoc.Forma_Pago, PaymentFormNames.FindPaymentMethod(PagoDoc.Forma_Pago), PagoDoc.Importe_Pago, PagoDoc.Fecha_Pago, PagoDoc.TPV_Pago, TerminalMaintenanceValidator.NombreTerminal(PagoDoc.TPV_Pago), PagoDoc.Pago_Aplazado, PagoDoc.Cobro_De_Remesa_Pago)
+            Next
+        End If
+
+        Dim CabImpresion As DsDocumentos.Documentos_CabeceraRow = DirectCast(Datos.Documentos_Cabecera.Rows(0), DsDocumentos.Documentos_CabeceraRow)
+        If Cabecera.Pendiente Then
+            Dim Pagado As Decimal = 0
+            Dim MaxLinea As Integer = 0
+            For Each R As DataRow In Datos.DocPagosImpresionAux.Select()
+                Dim PagoImp As DsDocumentos.DocPagosImpresionAuxRow = DirectCast(R, DsDocumentos.DocPagosImpresionAuxRow)
+                Pagado += PagoImp.Importe
+                MaxLinea = Math.Max(MaxLinea, CInt(PagoImp.Linea))
+            Next
+            ' The pending row uses Linea = highest payment line + 1, payment method 0, and the
+            ' amount still owed. Example: total 50.00 with 20.00 paid gives 30.00, marked as
+            ' deferred. It is added before the slot loop below, so it occupies one of the five
+            ' printed payment slots.
+            Datos.DocPagosImpresionAux.AddDocPagosImpresionAuxRow(CabImpresion.Serie, CabImpresion.Numero, MaxLinea + 1, 0, Traduc(5889), FPrecioParaTotal(Cabecera.Total_Con_Propina - Pagado), Date.Now, CabImpresion.Terminal, TerminalMaintenanceValidator.NombreTerminal(CabImpresion.Terminal), True, False)
+        End If
+
+        Dim PagosImp As DsDocumentos.DocPagosImpresionAuxRow() = DirectCast(Datos.DocPagosImpresionAux.Select(), DsDocumentos.DocPagosImpresionAuxRow())
+        ' Only the first five payment rows are printed, in Select order. Missing slots get "" and
+        ' 0. FP_nDesc is added without a Contains check, which works because Datos is created new
+        ' on every call.
+        For Indice As Integer = 1 To 5
+            Dim ColDescripcion As DataColumn = Datos.DocImpresionAux.Columns.Add(String.Format("FP_{0}Desc", Indice), GetType(String), "")
+            Dim NombreColumna As String = String.Format("Importe_Pago{0}", Indice)
+            Dim ColImporte As DataColumn
+            If Datos.Documentos_Cabecera.Columns.Contains(NombreColumna) Then
+                ColImporte = Datos.Documentos_Cabecera.Columns(NombreColumna)
+            Else
+                ColImporte = Datos.Documentos_Cabecera.Columns.Add(NombreColumna, GetType(Decimal), "")
+            End If
+            If PagosImp.Length >= Indice Then
+                Aux(ColDescripcion) = PagosImp(Indice - 1).FPDescripcion
+                CabImpresion(ColImporte) = PagosImp(Indice - 1).Importe
+            Else
+                Aux(ColDescripcion) = ""
+                CabImpresion(ColImporte) = 0
+            End If
+        Next
+
+        ' Only Dto1_Importe counts toward the line discount. The printed total discount adds the
+        ' header's Dto_Importe.
+        Dim DtoLineas As Decimal
+        Dim Agrupaciones(2) As Decimal
+        For Each R As DataRow In Lin(1).Select()
+            Dim LineaDoc As DsDocumentos.Documentos_LineasRow = DirectCast(R, DsDocumentos.Documentos_LineasRow)
+            DtoLineas += LineaDoc.Dto1_Importe
+            ' Tipo_Agrupacion_General indexes a three-slot array, so values 1 to 3 are accepted
+            ' and 0 means ungrouped. A larger value throws IndexOutOfRangeException. Each group
+            ' adds the line's Base plus Importe_IVA.
+            If LineaDoc.Tipo_Agrupacion_General > 0 Then
+                Agrupaciones(CInt(LineaDoc.Tipo_Agrupacion_General - 1)) += LineaDoc.Base + LineaDoc.Importe_IVA
+            End If
+        Next
+        Aux.Importe_Dto_Lineas = DtoLineas
+        Aux.Importe_Dto_Total = DtoLineas + Cabecera.Dto_Importe
+
+        ' This runs only when at least one grouping label is non-blank. If the grouped amounts
+        ' fall short of Total_Documento, the shortfall is converted to cents and handed out 0.01
+        ' at a time to groups whose amount is above zero. Example: groups 3.33, 3.33 and 3.33
+        ' against a total of 10.00 leave 1 cent, which goes to the first group (3.34). Groups at
+        ' zero never receive a cent.
+        If Not String.IsNullOrEmpty(Aux.Agrupacion1.Trim()) OrElse Not String.IsNullOrEmpty(Aux.Agrupacion2.Trim()) OrElse Not String.IsNullOrEmpty(Aux.Agrupacion3.Trim()) Then
+            Dim SumaAgrupaciones As Decimal = Agrupaciones(0) + Agrupaciones(1) + Agrupaciones(2)
+            If SumaAgrupaciones < Cabecera.Total_Documento Then
+                Dim Diferencia As Integer = CInt(100 * (Cabecera.Total_Documento - SumaAgrupaciones))
+                For Idx As Integer = 1 To Diferencia
+                    If Agrupaciones(0) > 0 Then
+                        Agrupaciones(0) += 0.01D
+                        Idx += 1
+                    End If
+                    If Agrupaciones(1) > 0 And Idx <= Diferencia Then
+                        Agrupaciones(1) += 0.01D
+                        Idx += 1
+                    End If
+                    If Agrupaciones(2) > 0 And Idx <= Diferencia Then
+                        Agrupaciones(2) += 0.01D
+                        Idx += 1
+                    End If
+                Next
+            End If
+            Aux.Importe_Agrupacion1 = Agrupaciones(0)
+            Aux.Importe_Agrupacion2 = Agrupaciones(1)
+            Aux.Importe_Agrupacion3 = Agrupaciones(2)
+        End If
+
+        Aux.Coment_Seg_Imp_1 = ""
+        Aux.Coment_Seg_Imp_2 = ""
+        Aux.Coment_Seg_Imp_3 = ""
+        Aux.Coment_Seg_Imp_4 = ""
+        If Configuracion IsNot Nothing Then
+            Aux.Coment_Seg_Imp_1 = Configuracion.Comentario_1
+            Aux.Coment_Seg_Imp_2 = Configuracion.Comentario_2
+            Aux.Coment_Seg_Imp_3 = Configuracion.Comentario_3
+            Aux.Coment_Seg_Imp_4 = Configuracion.Comentario_4
+        End If
+
+        ' Tipo 4 prints only the delivery-note sub-lines that have Imprimir_Linea = 1. Modo < 3
+        ' decides whether detail rows are included.
+        If Cabecera.Tipo = 4 Then
+            Dim TaSubLineas As New zTableAdapter
+            Dim FiltroSubLineas As String = String.Format("(codNumero = {0}) And codSerie = {1}  and Imprimir_Linea = 1", Cabecera.Numero, SqlHelper.Cadena(Cabecera.Serie))
+            TaSubLineas.Fill(Datos.SubLineasAlbaran, "*", "SubLineasAlbaran", FiltroSubLineas, "", False, True, "")
+            CargarDetalleImpresionAlbaran(Datos, Copias, Modo < 3)
+        Else
+            CargarDetalleImpresion(Datos, Copias, Modo < 3)
+        End If
+
+        For Each Codigo As Decimal In CodigosCompuestos
+            Dim CodigoEntero As Integer = CInt(Codigo)
+            Dim Compuesto As New CodigoCompuesto(True)
+            ' Codes that cannot be read are left out silently.
+            If Compuesto.Leer(CodigoEntero) Then
+                Datos.CodigoCompuestoCalculado.AddCodigoCompuestoCalculadoRow(CodigoEntero, Compuesto.Calcular(Cabecera))
+            End If
+        Next
+
+        If zClsModifInternaCU.yoin.Activo Then
+            ' The code and points are given only when enabled and the total is at least 0.5, so
+            ' credit notes never get them. Points are total × 10, rounded away from zero: 12.35
+            ' gives 124.
+            If ConYoin AndAlso CDbl(Cabecera.Total_Documento) >= 0.5 Then
+                Aux.Yoin_Codigo = zClsModifInternaCU.yoin.Encriptar(Cabecera.Hora_Apertura, Cabecera.Total_Documento)
+                Aux.Yoin_Puntos = CInt(RoundRenverel(Cabecera.Total_Documento * 10, 0, MidpointRounding.AwayFromZero))
+            End If
+        End If
+
+        Return Datos
+    End Function
+
+End Class

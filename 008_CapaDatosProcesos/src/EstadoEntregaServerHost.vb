@@ -1,0 +1,10 @@
+Imports Nancy.Authentication.Stateless
+Imports Nancy
+
+Public Class EstadoEntregaServerHost
+  Inherits ServerHost
+  ''' <summary>
+  ''' A separate field from the base ServerHost's private _contexto.
+  ''' </summary>
+  Private ReadOnly _contexto As ContextHolder
+End Class

@@ -1,0 +1,3 @@
+Partial Public Class FiscalCoreConfigForm
+    Inherits CapaUtil.zFormBase
+End Class

@@ -1,0 +1,160 @@
+Imports VellaLio.Taxes.SharedBdpNet.DTOs
+Imports CapaDatos
+Imports CapaUtil
+Imports ControlFiscal
+
+Partial Public Class FiscalInvoiceBuilder
+
+    ''' <summary>
+    ''' Returns (record, "") on success, (Nothing, "") when the sale needs no fiscal record, and
+    ''' (Nothing, message) when the data is invalid.
+    ''' </summary>
+    Public Shared Function BuildFiscalInfo(ByVal documento As DocumentoVenta, ByVal regimenIva As VellaLio.Taxes.ES.RegimenIvaID, datosRectificacion As Object, Optional ByVal incluirTodasLineas As Boolean = False, Optional ByVal refrescarCliente As Boolean = False) As (info As FraCoreInfo, errorDesc As String)
+        ' A missing document or header is treated as "nothing to report" rather than as an error.
+        If documento Is Nothing OrElse documento.guc Is Nothing Then Return (Nothing, "")
+
+        Dim flags As DocumentoVenta.DocumentFlags = Nothing
+        Dim tipoOrigen As TiposDocumento = CType(0, TiposDocumento)
+        If datosRectificacion IsNot Nothing Then flags = CType(datosRectificacion, DocumentoVenta.DocumentFlags) : tipoOrigen = flags.haf
+
+        Dim tipoDocCliente As Decimal = documento.guc.TipoDocumento_Cliente
+        Dim nifCliente As String = documento.guc.CIF_Cliente
+        Dim paisCliente As Integer = documento.guc.PaisResidencia_Cliente
+        Dim nombreCliente As String = bjzd(documento.guc)
+        ' A customer only counts when both a document type above zero and a NIF are present.
+        ' Otherwise the recipient block is left empty.
+        Dim tieneCliente As Boolean = tipoDocCliente > 0 AndAlso String.IsNullOrEmpty(nifCliente) = False
+
+        Dim tipoDocumento As TiposDocumento = hpj(documento.guc.Tipo)
+        Dim tipoFiscal = hpj(tipoDocumento, tieneCliente, tipoOrigen)
+        ' Item2 False means this document type produces no fiscal record, so the function returns
+        ' without an error.
+        If Not tipoFiscal.Item2 Then Return (Nothing, "")
+
+        If String.IsNullOrEmpty(documento.guc.Num_Habitacion_Hotel) = False Then Return (Nothing, "") ' Sólo deben indicarse en las facturas reales, no en las pro-forma
+
+        Dim failModel As New FraCoreInfo
+        failModel.NIF_Emisor = documento.guc.VendedorNIF
+        failModel.TipoDocumento = tipoFiscal.Item1
+
+        If tieneCliente Then
+            ' With refrescarCliente, the customer file is reloaded before validation. The header
+            ' is overwritten too, so the sale itself keeps the corrected data.
+            If refrescarCliente AndAlso documento.guc.Codigo_Cliente > 0 Then
+                Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.agkz(documento.guc.Codigo_Cliente)
+                If cliente IsNot Nothing Then
+                    tipoDocCliente = cliente.TipoDocumento_Cliente
+                    nifCliente = cliente.Nif
+                    paisCliente = cliente.CodigoPaisResidencia_Cliente
+                    documento.guc.TipoDocumento_Cliente = tipoDocCliente
+                    documento.guc.CIF_Cliente = nifCliente
+                    documento.guc.PaisResidencia_Cliente = paisCliente
+                    documento.guc.Nombre_Cliente = cliente.Nombre_Fiscal
+                    documento.guc.Nombre_Fiscal_Largo = cliente.Nombre_Fiscal_Largo
+                    documento.guc.CP_Cliente = cliente.Codigo_Postal
+                    documento.guc.Direccion_Cliente = cliente.Direccion
+                    nombreCliente = bjzd(documento.guc)
+                End If
+            End If
+
+            Dim participante As New ControlFiscal.ParticipanteFiscal
+            participante.AsignarDesdeTipoDocumento_Cliente(nifCliente, tipoDocCliente, paisCliente)
+
+            ' The customer file is reloaded only when it was not already reloaded above.
+            ' Validation is then retried once.
+            If participante.ValorID_Error <> "" Then
+                If refrescarCliente = False AndAlso documento.guc.Codigo_Cliente > 0 Then
+                    Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.agkz(documento.guc.Codigo_Cliente)
+                    If cliente IsNot Nothing Then
+                        tipoDocCliente = cliente.TipoDocumento_Cliente
+                        nifCliente = cliente.Nif
+                        paisCliente = cliente.CodigoPaisResidencia_Cliente
+                        documento.guc.TipoDocumento_Cliente = tipoDocCliente
+                        documento.guc.CIF_Cliente = nifCliente
+                        documento.guc.PaisResidencia_Cliente = paisCliente
+                        documento.guc.Nombre_Cliente = cliente.Nombre_Fiscal
+                        documento.guc.Nombre_Fiscal_Largo = cliente.Nombre_Fiscal_Largo
+                        documento.guc.CP_Cliente = cliente.Codigo_Postal
+                        documento.guc.Direccion_Cliente = cliente.Direccion
+                        nombreCliente = cliente.Nombre_Fiscal
+
+                        participante.AsignarDesdeTipoDocumento_Cliente(nifCliente, tipoDocCliente, paisCliente)
+                    End If
+                End If
+
+                ' If the data is still invalid after the reload, the whole build stops with the
+                ' validation text.
+                If participante.ValorID_Error <> "" Then Return (Nothing, String.Format("ERROR EN LOS DATOS DEL CLIENTE: {0}", participante.ValorID_Error))
+            End If
+
+            failModel.Destinatario_TipoID = hpj(participante.TipoID)
+            failModel.Destinatario_ValorID = participante.ValorID
+            failModel.Destinatario_Descripcion = nombreCliente
+            failModel.Destinatario_CodigoPostal = documento.guc.CP_Cliente
+            failModel.Destinatario_Direccion = documento.guc.Direccion_Cliente
+            failModel.Destinatario_PaisAlfa2 = participante.IsoPaisIso2Letras
+        End If
+
+        ' The offset is taken once, so that the operation date uses the same offset as this run.
+        Dim offset As TimeSpan = DateTimeOffset.Now.Offset
+
+        failModel.Serie = documento.guc.Serie
+        ' Convert.ToInt32 throws rather than truncating when the number does not fit an Int32.
+        failModel.Numero = Convert.ToInt32(documento.guc.Numero)
+        failModel.FechaEmision = DateTimeOffset.Now
+        failModel.FechaOperacion = hpj(documento.guc, offset)
+        failModel.Descripcion = "Factura TPV"
+        failModel.ImporteTotal = documento.guc.Total_Documento
+        If tipoDocumento = TiposDocumento.FacturaRectificativa Then
+            failModel.FacturaRectificada_Serie = flags.hag
+            failModel.FacturaRectificada_Numero = Convert.ToInt32(flags.hah)
+            failModel.FacturaRectificada_Fecha = flags.hak
+            failModel.FacturaRectificada_Base = flags.han
+            failModel.FacturaRectificada_CuotaIVA = flags.hao
+            failModel.FacturaRectificada_CuotaRE = flags.hap
+            failModel.FacturaRectificada_ImporteTotal = flags.haq
+        End If
+
+        ' A ticket to correct takes its lines from the documents named in
+        ' Serie_Albaran/Num_Albaran, unless incluirTodasLineas asks for the ticket's own lines.
+        If incluirTodasLineas OrElse tipoDocumento <> TiposDocumento.TicketARectificar Then
+            For Each row As DsDocumentos.Documentos_LineasRow In documento.Lin(1).Select()
+                Dim errorLinea As String = hpj(failModel, regimenIva, row)
+                ' The first line error aborts the build, so no partial record is returned.
+                If errorLinea <> "" Then Return (Nothing, errorLinea)
+            Next
+        Else
+            Dim claves As New HashSet(Of String)
+            For Each row As DsDocumentos.Documentos_LineasRow In documento.Lin(1).Select()
+                ' The key doubles as the row filter. Quotes are doubled to escape them, and a
+                ' Nothing series becomes ''. For example, "A'1" with 7 gives Serie='A''1' AND
+                ' Numero=7.
+                Dim key As String = String.Format("Serie='{0}' AND Numero={1}", If(row.Serie_Albaran, "").Replace("'", "''"), row.Num_Albaran)
+                ' Several lines can share one source document. The set loads each document only
+                ' once, so its lines are not added twice.
+                If Not claves.Contains(key) Then
+                    claves.Add(key)
+                    Dim adaptador As New zTableAdapter
+                    Dim lineasAlbaran As New DsDocumentos.Documentos_LineasDataTable
+                    adaptador.Fill(lineasAlbaran, "*", "Documentos_Lineas", key, "", False, True, "")
+
+                    For Each lineaAlbaran As DsDocumentos.Documentos_LineasRow In lineasAlbaran.Select()
+                        Dim errorLinea As String = hpj(failModel, regimenIva, lineaAlbaran)
+                        If errorLinea <> "" Then Return (Nothing, errorLinea)
+                    Next
+                End If
+            Next
+        End If
+
+        ' Only the five header VAT slots are reported. A sixth rate would have no slot.
+        failModel.DesgloseIva = New List(Of FraCoreInfo_DesgloseIva)
+        hpj(failModel.DesgloseIva, documento.guc.Base1, documento.guc.IVA1, documento.guc.Importe_IVA1, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.guc.Base2, documento.guc.IVA2, documento.guc.Importe_IVA2, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.guc.Base3, documento.guc.IVA3, documento.guc.Importe_IVA3, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.guc.Base4, documento.guc.IVA4, documento.guc.Importe_IVA4, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.guc.Base5, documento.guc.IVA5, documento.guc.Importe_IVA5, 0D, 0D)
+
+        Return (failModel, "")
+    End Function
+
+End Class

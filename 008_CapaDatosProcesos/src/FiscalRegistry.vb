@@ -1,0 +1,283 @@
+Imports CapaDatos
+Imports CapaUtil
+Imports Traducs.Traducs
+Imports vb = Microsoft.VisualBasic
+
+Partial Public Class FiscalRegistry
+    Inherits zMantenimiento
+
+    ''' <summary>
+    ''' The numeric values are compared against Convert.ToInt32 of Tipo_Documento, so they must stay
+    ''' equal to the stored document type codes.
+    ''' </summary>
+    Public Enum DocumentKind
+
+        LIQ = 0
+        TIC = 1
+        ALB = 2
+        FAC = 3
+        PRO = 4
+        PED = 5
+        SUS = 6
+        ABON = 7
+        DEVO = 8
+
+    End Enum
+
+    ''' <summary>
+    ''' Checks the edited header column first. Then, for every column, it runs the design checks
+    ''' below, which tie each document type to the print designs it may use. The first part reports
+    ''' through MsgError; the design checks report through ActivaError.
+    ''' </summary>
+    Protected Overrides Sub ValidarCampoCabecera(ByRef Columna As DataColumn, ByRef rowEnCurso As DataRow, ByRef NuevoValor As Object, ByRef MsgError As String)
+        Select Case Columna.ColumnName
+            Case "Serie"
+                ' The series code itself is validated only on a new record with no data yet. The
+                ' Serie_Incorrecta test below applies in every case.
+                If MasterNuevo AndAlso Not HayDatos() Then
+                    MsgError = BuildInfo2.ValidarCodigo(RowSerie.Serie, True)
+                    If MsgError.Length > 0 Then Return
+
+                End If
+
+                If Serie_Incorrecta(RowSerie.Serie) Then
+                    MsgError = Traduc(21869)
+                    Return
+
+                End If
+
+            Case "VendedorNIF"
+                ' Ponemos en blanco las cadenas nulas.
+                RowSerie.VendedorNIF = AppSettings.CadenaNoNula(RowSerie.VendedorNIF)
+
+            Case "Iva_Incluido"
+                ' A change of the tax-included flag away from its initial value is refused for
+                ' series that Serie_Albaranes detects as delivery-note series.
+                If RowSerie.Iva_Incluido <> IvaIncluidoInicial Then
+
+                    If Serie_Albaranes(RowSerie.Serie) Then
+                        MsgError = String.Format(Traduc(8780), AppState.GeneralParams.Nombre_Impuesto_Corto)
+
+                    End If
+
+                End If
+            Case "Tipo_Documento"
+
+                ' Cuando cambien el tipo de documento podrían estar cambiando el tipo series.
+                If Convert.ToInt32(RowSerie.Tipo_Documento) <> TipoDocumentoInicial Then
+
+                    If Serie_Albaranes(RowSerie.Serie) Then
+                        ' Cuando hay cambio de tipo de documento en series detectadas de tipo albaranes,
+                        ' no está permitido.
+                        MsgError = Traduc(21870)
+                    Else
+                        ' Si el tipo de documento es ticket o factura, nos cargamos los datos de
+                        ' clientes generales.
+                        If Convert.ToInt32(RowSerie.Tipo_Documento) = DocumentKind.TIC OrElse
+                            Convert.ToInt32(RowSerie.Tipo_Documento) = DocumentKind.FAC Then
+
+                            RowSerie.Cta_Clientes = ""
+                            RowSerie.Separado_Agrupado = 0
+                            RowSerie.Cta_Propinas = ""
+                            RowSerie.CtaClienteGeneral_Propia = 0
+                            RowSerie.RupturaCliente = False
+                            RowSerie.AgruparCantidad = 0
+                        End If
+
+                        ' En el resto de tipos de documento nos cargamos también
+                        ' las cuentas de ventas.
+                        If Convert.ToInt32(RowSerie.Tipo_Documento) = DocumentKind.ALB OrElse
+                            Convert.ToInt32(RowSerie.Tipo_Documento) = DocumentKind.PRO OrElse
+                            Convert.ToInt32(RowSerie.Tipo_Documento) = DocumentKind.PED OrElse
+                            Convert.ToInt32(RowSerie.Tipo_Documento) = DocumentKind.SUS OrElse
+                            Convert.ToInt32(RowSerie.Tipo_Documento) = DocumentKind.ABON OrElse
+                            Convert.ToInt32(RowSerie.Tipo_Documento) = DocumentKind.DEVO Then
+
+                            ' This list repeats the six fields cleared for TIC and FAC and adds
+                            ' the sales account fields. LIQ is in neither list, so a change to LIQ
+                            ' keeps all of them.
+                            RowSerie.Cta_Clientes = ""
+                            RowSerie.Separado_Agrupado = 0
+                            RowSerie.Cta_Propinas = ""
+                            RowSerie.CtaClienteGeneral_Propia = 0
+                            RowSerie.RupturaCliente = False
+                            RowSerie.AgruparCantidad = 0
+                            RowSerie.Cta_Ventas = ""
+                            RowSerie.SerieContaplus = ""
+                            RowSerie.AplicarCtaPorArticulo = False
+                        End If
+
+                    End If
+                End If
+
+            Case "Tipo_Iva"
+                If Not New TaxCalculator().Leer(RowSerie.Tipo_Iva) Then
+                    MsgError = String.Format(Traduc(6477), AppState.GeneralParams.Nombre_Impuesto_Corto)
+                End If
+
+        End Select
+
+        ' Each check below is gated by PuedoValidar with its own message and the pair of columns
+        ' it relates. It runs whatever column was edited. Design names are trimmed and their
+        ' prefix is compared case-insensitively.
+        Dim tipoDoc As DocumentKind
+        Dim disenoDoc As String
+
+        If PuedoValidar(rowEnCurso, Columna, Traduc(21871), "Tipo_Documento", "Diseno_Albaranes") Then
+
+            tipoDoc = Convert.ToInt32(RowSerie.Tipo_Documento)
+            disenoDoc = RowSerie.Diseno_Albaranes.Trim
+
+            Select Case tipoDoc
+
+                ' These types need a delivery-note design. TIC, FAC, LIQ and SUS have no such
+                ' requirement here.
+                Case DocumentKind.ALB, DocumentKind.PRO, DocumentKind.PED, DocumentKind.ABON, DocumentKind.DEVO
+                    If disenoDoc.Length = 0 Then
+                        ActivaError("")
+
+                    End If
+            End Select
+
+        End If
+
+        If PuedoValidar(rowEnCurso, Columna, Traduc(21872), "Tipo_Documento", "Diseno_Facturas") Then
+
+            tipoDoc = Convert.ToInt32(RowSerie.Tipo_Documento)
+            disenoDoc = RowSerie.Diseno_Facturas.Trim
+
+            Select Case tipoDoc
+
+                ' LIQ needs an invoice design that starts with neither FRA nor FRE.
+                Case DocumentKind.LIQ
+                    If disenoDoc.Length = 0 Then
+                        ActivaError("")
+
+                    ElseIf disenoDoc.Substring(0, 3).ToUpper = "FRA" OrElse
+                            disenoDoc.Substring(0, 3).ToUpper = "FRE" Then
+                        ActivaError("")
+
+                    End If
+
+            End Select
+
+        End If
+
+        If PuedoValidar(rowEnCurso, Columna, Traduc(21873), "Tipo_Documento", "Diseno_Facturas_Opcional") Then
+
+            tipoDoc = Convert.ToInt32(RowSerie.Tipo_Documento)
+            disenoDoc = RowSerie.Diseno_Facturas_Opcional.Trim
+
+            Select Case tipoDoc
+
+                ' The optional design may stay empty for LIQ, but if set it follows the same
+                ' prefix rule.
+                Case DocumentKind.LIQ
+                    If disenoDoc.Length > 0 AndAlso
+                        (disenoDoc.Substring(0, 3).ToUpper = "FRA" OrElse
+                            disenoDoc.Substring(0, 3).ToUpper = "FRE") Then
+                        ActivaError("")
+
+                    End If
+
+            End Select
+
+        End If
+
+        If PuedoValidar(rowEnCurso, Columna, Traduc(21874), "Tipo_Documento", "Diseno_Facturas") Then
+
+            tipoDoc = Convert.ToInt32(RowSerie.Tipo_Documento)
+            disenoDoc = RowSerie.Diseno_Facturas.Trim
+
+            Select Case tipoDoc
+
+                ' Tickets need a design starting with FRE; the optional one may be empty.
+                Case DocumentKind.TIC
+                    If disenoDoc.Length = 0 Then
+                        ActivaError("")
+
+                    ElseIf disenoDoc.Substring(0, 3).ToUpper <> "FRE" Then
+                        ActivaError("")
+
+                    End If
+
+            End Select
+
+        End If
+
+        If PuedoValidar(rowEnCurso, Columna, Traduc(21875), "Tipo_Documento", "Diseno_Facturas_Opcional") Then
+
+            tipoDoc = Convert.ToInt32(RowSerie.Tipo_Documento)
+            disenoDoc = RowSerie.Diseno_Facturas_Opcional.Trim
+
+            Select Case tipoDoc
+
+                Case DocumentKind.TIC
+                    If disenoDoc.Length > 0 AndAlso
+                        disenoDoc.Substring(0, 3).ToUpper <> "FRE" Then
+                        ActivaError("")
+
+                    End If
+
+            End Select
+
+        End If
+
+        If PuedoValidar(rowEnCurso, Columna, Traduc(21876), "Tipo_Documento", "Diseno_Facturas") Then
+
+            tipoDoc = Convert.ToInt32(RowSerie.Tipo_Documento)
+            disenoDoc = RowSerie.Diseno_Facturas.Trim
+
+            Select Case tipoDoc
+
+                ' Invoices need a design starting with FRA; the optional one may be empty.
+                Case DocumentKind.FAC
+                    If disenoDoc.Length = 0 Then
+                        ActivaError("")
+
+                    ElseIf disenoDoc.Substring(0, 3).ToUpper <> "FRA" Then
+                        ActivaError("")
+
+                    End If
+
+            End Select
+
+        End If
+
+        If PuedoValidar(rowEnCurso, Columna, Traduc(21877), "Tipo_Documento", "Diseno_Facturas_Opcional") Then
+
+            tipoDoc = Convert.ToInt32(RowSerie.Tipo_Documento)
+            disenoDoc = RowSerie.Diseno_Facturas_Opcional.Trim
+
+            Select Case tipoDoc
+
+                Case DocumentKind.FAC
+                    If disenoDoc.Length > 0 AndAlso
+                        disenoDoc.Substring(0, 3).ToUpper <> "FRA" Then
+                        ActivaError("")
+
+                    End If
+
+            End Select
+
+        End If
+
+        If PuedoValidar(rowEnCurso, Columna, Traduc(22433), "Tipo_Documento", "Diseno_Facturas") Then
+
+            tipoDoc = Convert.ToInt32(RowSerie.Tipo_Documento)
+            disenoDoc = RowSerie.Diseno_Facturas.Trim
+            ' SUS needs a design whose first four characters are FSUS. It has no optional-design
+            ' check.
+            If tipoDoc = DocumentKind.SUS Then
+                If disenoDoc.Length = 0 Then
+                    ActivaError("")
+
+                ElseIf disenoDoc.Substring(0, 4).ToUpper <> "FSUS" Then
+                    ActivaError("")
+
+                End If
+            End If
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class FormHistoricoCierresAutomaticos
+
+End Class

@@ -1,0 +1,68 @@
+Imports CapaUtil
+Imports System.Data.Common
+Imports System.Data.SqlClient
+Imports ControlFiscal
+Imports System.Numerics
+Imports BdpNetExtensions
+Imports ReportUtilCRXI
+Imports CrystalDecisions.CrystalReports.Engine
+Imports CrystalDecisions.Shared
+
+
+Partial Public MustInherit Class EntityBase(Of TEntity As {EntityBase(Of TEntity, TTable, TRow), New}, TTable As {DataTable, New}, TRow As DataRow)
+    Implements ControlFiscal.IEntity
+
+    ''' <summary>
+    ''' TEntity must derive from this class and have a parameterless constructor, so New TEntity
+    ''' gives the concrete entity type.
+    ''' </summary>
+    Private _entityId As String
+    Private _status As ControlFiscal.EntityStatus
+    Private _message As String
+    Protected Table As TTable
+    Protected Row As TRow
+
+    Protected MustOverride Function CreateRow(table As TTable) As TRow
+
+    ''' <summary>
+    ''' As the default property, derived code can write Me(row) to read or store the serialized
+    ''' bytes of that row.
+    ''' </summary>
+    Default Protected MustOverride Property SerializedData(dr As TRow) As Byte()
+
+    Protected MustOverride Sub RemoveRow(row As TRow)
+
+
+End Class
+
+Public Class DataModels
+
+    Public Class ResultRecord
+        Public Property Description As String
+
+        Private _serialized() As Byte
+        Private _hash As String
+        Private _signature As String
+    End Class
+
+    Public Class InvoiceSummary
+        Public Total As Decimal
+        Public TaxAmount As Decimal
+        Public IssueDate As Date
+        Public DueDate As Date
+        Public Series As String
+        Public Number As String
+        Public IsCancelled As Boolean
+        Public IsPaid As Boolean
+        Public IsSent As Boolean
+        Public Notes As List(Of String)
+    End Class
+
+    Public Class ValidationOutcome
+        Public IsValid As Boolean
+        Public HasWarnings As Boolean
+        Public IsLocked As Boolean
+        Public Reason As String
+    End Class
+
+End Class

@@ -1,0 +1,104 @@
+Imports BrabeRo.WebLink_Comandos_InOut
+
+''' <summary>
+''' Devuelve la activación de un módulo
+''' </summary>
+Public Class GetIsModuleEnabledCommand
+    Inherits CapaUtil.BdpSocketCommand(Of wsInputGetIsModuleEnabled, wsOutputGetIsModuleEnabled)
+
+    Public Overrides ReadOnly Property sID As String
+        Get
+            Return StringTable.GetValue(Of String)(-938031256)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Maps a module id to its licence flag. Ids are matched as whole strings, so "01" does not
+    ''' match "1".
+    ''' </summary>
+    Public Overrides Sub EjecutarProceso(oEntrada As wsInputGetIsModuleEnabled, oSalida As wsOutputGetIsModuleEnabled, ausEmisor As CapaUtil.IBdpSocketSessionInfo)
+        'Selección de bloque
+        Try
+            Select Case oEntrada.ModuleId
+                Case "1"  '  MODULOS_IdEkon
+                    oSalida.Enabled = AppConfiguration.ablv()
+                Case "2"  '  MODULOS_IdReservas
+                    oSalida.Enabled = AppConfiguration.ablx()
+                Case "9"  '  MODULOS_IdAlmacen
+                    oSalida.Enabled = AppConfiguration.ablz()
+                Case "A"  '  MODULOS_IdNominas
+                    oSalida.Enabled = AppConfiguration.abnf()
+                Case "B"  '  MODULOS_IdSAT
+                    oSalida.Enabled = AppConfiguration.abng()
+                Case ""  '  MODULOS_IdCartas
+                    oSalida.Enabled = AppConfiguration.abnh()
+                Case "D"  '  MODULOS_IdCitas
+                    oSalida.Enabled = AppConfiguration.abni()
+                Case "E"  '  MODULOS_IdAvisos
+                    oSalida.Enabled = AppConfiguration.abnj()
+                Case "F"  '  MODULOS_IdFacturacion
+                    oSalida.Enabled = AppConfiguration.abma()
+                Case "G"  '  MODULOS_IdContabilidad
+                    oSalida.Enabled = AppConfiguration.abmb()
+                Case "H"  '  MODULOS_IdInventario
+                    oSalida.Enabled = AppConfiguration.abml()
+                Case "I"  '  MODULOS_IdEleGestion
+                    oSalida.Enabled = AppConfiguration.abmc()
+                Case "J"  '  MODULOS_IdAgentes
+                    oSalida.Enabled = AppConfiguration.abme()
+                Case "K"  '  MODULOS_IdProveedores
+                    oSalida.Enabled = AppConfiguration.abmf()
+                Case "L"  '  MODULOS_IdParcelas
+                    oSalida.Enabled = AppConfiguration.abmg()
+                Case "M"  '  MODULOS_IdCentros
+                    oSalida.Enabled = AppConfiguration.abmh()
+                Case "N"  '  MODULOS_IdEleProduccion
+                    oSalida.Enabled = AppConfiguration.abmd()
+                Case "O"  '  MODULOS_IdTelefoniaCrm
+                    oSalida.Enabled = AppConfiguration.abmi()
+                Case "P"  '  MODULOS_IdPresupuestos
+                    oSalida.Enabled = AppConfiguration.abmj()
+                Case "Q"  '  MODULOS_IdPedidos
+                    oSalida.Enabled = AppConfiguration.abmk()
+                Case "R"  '  MODULOS_IdAlbaranesCliente
+                    oSalida.Enabled = AppConfiguration.abmm()
+                Case "S"  '  MODULOS_IdFacturasCliente
+                    oSalida.Enabled = AppConfiguration.abmn()
+                Case "U"  '  MODULOS_IdTPV
+                    oSalida.Enabled = AppConfiguration.abnb()
+                Case "V"  '  MODULOS_IdContratos
+                    oSalida.Enabled = AppConfiguration.abmo()
+                Case "W"  '  MODULOS_IdAlertasMensajes
+                    oSalida.Enabled = AppConfiguration.abmv()
+                Case "X"  '  MODULOS_IdIAestadisticas
+                    oSalida.Enabled = AppConfiguration.abnc()
+                ' "Ç" and "Ñ" must arrive as these exact characters. Any other character falls
+                ' through to Case Else and reports False.
+                Case "Ç"  '  MODULOS_IdCajas
+                    oSalida.Enabled = AppConfiguration.abmp()
+                Case "Ñ"  '  MODULOS_IdMantenimientoInmuebles
+                    oSalida.Enabled = AppConfiguration.abmu()
+                ' "81" and "82" are two-character ids, checked as whole strings and not as "8"
+                ' plus a digit.
+                Case "81"  '  MODULOS_IdOT
+                    oSalida.Enabled = AppConfiguration.abpg()
+                Case "82"  '  MODULOS_IdNFC
+                    oSalida.Enabled = AppConfiguration.abph()
+
+                Case "3", "4", "5", "6", "7", "8", "T"
+
+                ' This id reads a configuration setting rather than one of the licence methods.
+                Case "SincronizacionCentral"
+                    oSalida.Enabled = AppConfiguration.Configuration.EsSincroAgenteCentral
+
+                Case Else
+                    ' Any unlisted id reports False instead of an error.
+                    oSalida.Enabled = False
+            End Select
+        Catch ex As Exception
+            ' Any exception is returned as message text, and Enabled keeps whatever value it held
+            ' before the failure.
+            oSalida.ErrorMessage = ex.Message
+        End Try
+    End Sub
+End Class

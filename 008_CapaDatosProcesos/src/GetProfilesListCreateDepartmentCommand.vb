@@ -1,0 +1,9 @@
+Imports BrabeRo.WebLink_Comandos_InOut
+
+''' <summary>
+''' Declares only its types and shares wsOutputGetProfilesList with the article variants.
+''' </summary>
+Public Class GetProfilesListCreateDepartmentCommand
+    Inherits CapaUtil.RenverelSocketCommand(Of wsInputGetProfilesListCreateDepartment, wsOutputGetProfilesList)
+
+End Class

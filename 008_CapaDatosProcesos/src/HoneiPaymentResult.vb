@@ -1,0 +1,6 @@
+''' <summary>
+''' Holds the raw response text. The read-only auto property can be assigned only inside this class.
+''' </summary>
+Public Class HoneiPaymentResult
+    Public ReadOnly Property RawResponse As String
+End Class

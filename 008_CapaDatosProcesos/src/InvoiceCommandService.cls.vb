@@ -1,0 +1,444 @@
+Imports CapaDatos
+Imports CapaDatos_Gestion
+
+Imports CapaUtil
+Imports CapaUtil.ModTiposTpv
+
+Partial Public Class InvoiceCommandService
+
+#Region "Atributos"
+
+    Private _priceCatalog As PriceCatalog
+    Private _catalogHolder As CatalogHolder
+    Private _catalogIndex As CatalogIndex
+    Private _storeRegistry As StoreRegistry
+    Private _orderLineService As OrderLineService
+    Private _productCatalogState As ProductCatalogState
+
+    Private _log As ILog
+
+#End Region
+
+#Region "Métodos"
+
+    ''' <summary>
+    ''' Validates the order, then reserves a number and creates, finalizes and distributes the
+    ''' document. Each rejection returns its own result code and logs the reason.
+    ''' </summary>
+    Private Function InvoiceOrder(ByVal order As Order2, ByVal terminal As Decimal, ByVal employee As Decimal,
+                         ByVal email As String, ByVal printDocument As Boolean, ByVal passerbyCustomer As PassThroughClientDocument.DatosClienteDePaso) As InvoiceResult
+
+        Dim usesPendingSeries As Boolean
+        Dim isWeblink As Boolean
+        Dim ticketZeroWeblink As Boolean
+        Dim ticketZeroPending As Boolean
+        Dim isTicketZero As Boolean
+        Dim numberReserved As Boolean
+
+        _log.AnyadirMensaje("> FACTURAR COMANDA")
+
+        ' Intermediate orders are rejected before any other check.
+        If order.Header.Tipo = CByte(CapaUtil.ModTiposTpv.TiposComanda.Intermedia) Then
+            _log.AnyadirMensaje("  Imposible facturar: Tipo de comanda intermedia.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Comanda_Intermedia)
+        End If
+
+        Dim customerStatus = Me.ValidateCustomerId(passerbyCustomer.CIF, CInt(passerbyCustomer.TipoDocumento), passerbyCustomer.PaisResidencia)
+        If customerStatus <> InvoiceResult.ResultCode.Correcto Then
+            _log.AnyadirMensaje("  Imposible facturar: Identificador cliente incorrecto (Id fiscal y país residencia).")
+            Return New InvoiceResult(customerStatus)
+        End If
+
+        ' Payments must cover the total including tip; paying more is allowed.
+        If order.PaidAmount < order.Header.Total_Con_Propina Then
+            _log.AnyadirMensaje("  Imposible facturar: Importe pagos inferior al total.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Importe_Pagos_Menor_Total)
+        End If
+
+        If order.HasBatches Then
+            _log.AnyadirMensaje("  Imposible facturar: Comanda con lotes.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Lotes)
+        End If
+
+        Dim terminalOptions = Me._catalogIndex.GetTerminalOptions(terminal)
+        Dim terminalConfig As PosTerminalConfig
+
+        Dim optionsStatus = terminalOptions.GetStatus()
+        If optionsStatus <> ProductOptions.ProductOptionsKind.Correcto Then
+            _log.AnyadirMensaje(String.Format("  Imposible facturar: Error al obtener ParamTpv {0}", CInt(optionsStatus)))
+            Return New InvoiceResult(optionsStatus)
+        End If
+
+        ' The session supplies the work date and shift used for number reservation and the
+        ' document.
+        Dim employeeSession = ServiceRegistry.Current().Sessions.GetSession(terminal)
+        If employeeSession.GetStatus() <> 0 Then
+            Return New InvoiceResult(InvoiceResult.ResultCode.Error_Obteniendo_Configuracion_Empleado)
+        End If
+
+        Dim workDate As Date = employeeSession.GetValue().WorkDate
+        Dim shiftNumber As Integer = employeeSession.GetValue().ShiftNumber
+
+        terminalConfig = terminalOptions.GetValue()
+
+        ' Every payment must be Normal or Pago_A_Cuenta. The first payment of any other type
+        ' rejects the whole order.
+        For Each payment As CapaDatos.DsComandas.Comandas_PagosRow In order.Lin(9).Select()
+            Select Case terminalConfig.GetSpecialPaymentType(payment.Forma_Pago, True)
+                Case ModTiposTpv.TiposFPEspeciales.Normal, ModTiposTpv.TiposFPEspeciales.Pago_A_Cuenta
+                    Continue For
+            End Select
+            _log.AnyadirMensaje("  Imposible facturar: Comanda con pagos con FP de tipo no válido.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.FormaPago_No_Valida)
+        Next
+
+        Dim seriesCommand = _storeRegistry.GetSeriesCatalog(terminal)
+        Dim seriesCatalog As TerminalSeriesCatalog
+
+        seriesCommand.GetStatus()
+
+        seriesCatalog = seriesCommand.GetValue()
+
+        Dim customerDocument = Me.GetCustomerDocument(order)
+        Dim invoiceSeries = Me.GetInvoiceSeries(order.Header, seriesCatalog)
+        If invoiceSeries = "" Then
+            _log.AnyadirMensaje("  Imposible facturar: Serie de facturación no definida.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Serie_No_Definida)
+        End If
+
+        Dim targetSeries = invoiceSeries
+        Dim documentType = Me.GetDocumentType(order.Header)
+        If documentType = ModTiposTpv.TiposDocumento.No_Definido Then
+            _log.AnyadirMensaje("  Imposible facturar: Tipo de documento no válido.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Tipo_Documento_Pendiente_No_Permitido)
+        End If
+
+        If order.Header.Tipo = ModTiposTpv.TiposComanda.SD Then
+            If Not customerDocument.IsExempt AndAlso Not customerDocument.IsRectified Then
+                _log.AnyadirMensaje("  Imposible facturar: Comanda de SD sin cliente.")
+                Return New InvoiceResult(InvoiceResult.ResultCode.SD_Sin_Cliente)
+            End If
+            If customerDocument.TerminalId.Trim = "" Then
+                _log.AnyadirMensaje("  Imposible facturar: Comanda de SD sin dirección de entrega.")
+                Return New InvoiceResult(InvoiceResult.ResultCode.SD_Sin_Direccion)
+            End If
+            ' The terminal default driver fills in only a missing one. The second check rejects
+            ' the order when no default is set either.
+            If order.Header.Repartidor = 0 Then
+                order.Header.Repartidor = terminalConfig.TerminalSettings.Repartidor_PorDefecto
+            End If
+            If order.Header.Repartidor = 0 Then
+                _log.AnyadirMensaje("  Imposible facturar: Comanda de SD sin repartidor.")
+                Return New InvoiceResult(InvoiceResult.ResultCode.SD_Sin_Repartidor)
+            End If
+        End If
+
+        If Not Me.CheckDemoLimit() Then
+            _log.AnyadirMensaje("  Imposible facturar: Límite demo superado.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Demo_Limite_Superado)
+        End If
+
+        If order.Header.Total_Lineas = 0 Then
+            ' With no line total, a discount alone or a surcharge alone is rejected. Both together
+            ' pass only when they cancel out, e.g. surcharge 5 and discount 5 giving Total_Comanda
+            ' 0.
+            If (order.Header.Recargo_Total > 0 Xor order.Header.Dto_Total > 0) Or ((order.Header.Recargo_Total > 0 AndAlso order.Header.Dto_Total > 0) AndAlso order.Header.Total_Comanda <> 0) Then
+                _log.AnyadirMensaje("  Imposible facturar: Comanda con total cero, descuento y recargo.")
+                Return New InvoiceResult(InvoiceResult.ResultCode.Comanda_Con_Total_Cero_y_Descuento)
+            End If
+        End If
+
+        If order.HasTooManyVatRates() Then
+            _log.AnyadirMensaje("  Imposible facturar: Comanda con más de 5 IVAs.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Mas_De_Cinco_IVAs)
+        End If
+
+        Dim deliveredAmount = order.Header.Importe_Entregado
+
+
+        Dim header = New DocumentHeader
+        header.DocumentNumber = invoiceSeries
+
+        header.DocumentSeries = targetSeries
+        header.DocumentType = documentType
+
+        header.SubtotalAmount = order.Header.Total_Con_Propina
+
+        header.IsSynced = False
+        ' IsSynced ends True only when the order has at least one payment row. Each payment adds
+        ' one line with its method and amount.
+        For Each payment As CapaDatos.DsComandas.Comandas_PagosRow In order.Lin(9).Select()
+            header.IsSynced = True
+            header.Lines.Add(New PaymentMethodAmount With {._paymentMethod = terminalConfig.GetPaymentMethod(payment.Forma_Pago, True), ._amount = payment.Importe})
+        Next
+
+        ' Email needs an email configuration code above zero, plus either an explicit address or a
+        ' customer flagged both enabled and printed.
+        header.SendByEmail = (terminalConfig.TerminalSettings.Codigo_Config_Email > 0 AndAlso (Not String.IsNullOrEmpty(email) OrElse ((customerDocument.IsEnabled AndAlso customerDocument.IsPrinted))))
+
+        If printDocument Then
+            header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Imprimir
+        Else
+            header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.No_Imprimir
+        End If
+
+        Const isTest = False
+        ' DocumentNumber still holds the main invoice series from above. It is the base of the
+        ' override chain and later acts as the reference for detecting a rerouted series.
+        header.DocumentSeries = header.DocumentNumber
+
+        Dim alternativeSeries = ""
+        If order.UsesAlternativeSeries Then
+            alternativeSeries = seriesCatalog.GetAlternativeSeries(CType(order.Header.Tipo, TiposComanda))
+        End If
+        If alternativeSeries <> "" Then
+            header.DocumentSeries = alternativeSeries
+        End If
+
+
+        ' The order of these overrides sets precedence and the last assignment wins. With
+        ' PaymentSeriesPrevails False, a pending invoice beats the payment-method series. With it
+        ' True, the payment-method series beats pending and clears usesPendingSeries. A gift
+        ' series and then a weblink series override both in either mode.
+        If AppConfig.Settings.PaymentSeriesPrevails = False Then
+
+            Dim paymentSeries = seriesCatalog.GetPaymentMethodSeries(terminalConfig.GetPaymentMethodKey(header.PaymentMethodCode))
+            If paymentSeries <> "" Then
+                header.DocumentSeries = paymentSeries
+            End If
+
+            If order.IsPendingInvoice Then
+                header.DocumentSeries = seriesCatalog.GetPendingSeries(CType(order.Header.Tipo, TiposComanda))
+                usesPendingSeries = True
+            End If
+        Else
+            If order.IsPendingInvoice Then
+                header.DocumentSeries = seriesCatalog.GetPendingSeries(CType(order.Header.Tipo, TiposComanda))
+                usesPendingSeries = True
+            End If
+
+            Dim paymentSeries = seriesCatalog.GetPaymentMethodSeries(terminalConfig.GetPaymentMethodKey(header.PaymentMethodCode))
+            If paymentSeries <> "" Then
+                header.DocumentSeries = paymentSeries
+                usesPendingSeries = False
+            End If
+        End If
+
+        If order.Header.Regalo Then
+            header.DocumentSeries = seriesCatalog.GetGiftSeries(CType(order.Header.Tipo, TiposComanda))
+        End If
+
+        If order.Header.ComandaFacturada_Weblink Then
+            header.DocumentSeries = seriesCatalog.GetWeblinkSeries(CType(order.Header.Tipo, TiposComanda))
+            usesPendingSeries = True
+            isWeblink = True
+        End If
+
+
+        ' AndAlso binds tighter than OrElse, so this reads as (pending series that is a
+        ' ticket-zero series) OrElse (weblink order on a weblink series). Either case turns the
+        ' document into Ticket_0 and records which route caused it for the series check below.
+        If usesPendingSeries AndAlso seriesCatalog.IsTicketZeroSeries(header.DocumentSeries) OrElse
+           order.Header.ComandaFacturada_Weblink AndAlso seriesCatalog.IsWeblinkSeries(header.DocumentSeries) Then
+
+            header.DocumentType = ModTiposTpv.TiposDocumento.Ticket_0
+            isTicketZero = True
+            ticketZeroPending = usesPendingSeries
+            ticketZeroWeblink = isWeblink
+        End If
+
+        ' Only a rerouted series is checked. Its VAT type and VAT-included flag must equal the
+        ' main series, or the document would be taxed differently from the order.
+        If header.DocumentSeries <> header.DocumentNumber Then
+            If seriesCatalog.GetVatType(header.DocumentNumber) <> seriesCatalog.GetVatType(header.DocumentSeries) OrElse
+               seriesCatalog.GetVatIncluded(header.DocumentNumber) <> seriesCatalog.GetVatIncluded(header.DocumentSeries) Then
+                _log.AnyadirMensaje("  Imposible facturar: La configuración del IVA de la serie principal no coincide con la serie de destino.")
+                Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Configuracion_IVAs_Diferente)
+            End If
+        End If
+
+        Select Case header.DocumentType
+            Case ModTiposTpv.TiposDocumento.Ticket, ModTiposTpv.TiposDocumento.Factura_Simplificada
+                If Not seriesCatalog.IsSimplifiedSeries(header.DocumentSeries) Then
+                    _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de FS.")
+                    Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
+                End If
+            Case ModTiposTpv.TiposDocumento.Ticket_0
+                If ticketZeroPending Then
+                    If Not seriesCatalog.IsTicketZeroSeries(header.DocumentSeries) Then
+                        _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de ticket 0.")
+                        Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
+                    End If
+                ElseIf ticketZeroWeblink Then
+                    If Not seriesCatalog.IsWeblinkSeries(header.DocumentSeries) Then
+                        _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de albaranes weblink.")
+                        Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
+                    End If
+
+                Else
+                    _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de FS.")
+                    Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
+                End If
+            Case Else
+                _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de FS.")
+                Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
+        End Select
+
+        ' On a rerouted series, every payment method that has its own series must map to that same
+        ' series. Payment methods without a series are ignored.
+        If header.DocumentSeries <> header.DocumentNumber Then
+            For Each line In header.Lines
+                Dim lineSeries = seriesCatalog.GetPaymentMethodSeries(terminalConfig.GetPaymentMethodKey(line._paymentMethod.Codigo))
+                If lineSeries <> "" Then
+                    If lineSeries <> header.DocumentSeries Then
+                        _log.AnyadirMensaje("  Imposible facturar: Más de una serie de destino.")
+                        Return New InvoiceResult(InvoiceResult.ResultCode.Mas_De_Una_Serie_Destino)
+                    End If
+                End If
+            Next
+        End If
+
+        ' A TipAmount at or below zero, or below the subtotal, is raised to the subtotal. E.g.
+        ' subtotal 20 and TipAmount 25 stays 25, giving ChangeAmount 5 below; TipAmount 15 becomes
+        ' 20, giving 0.
+        If header.TipAmount <= 0 OrElse header.TipAmount < header.SubtotalAmount Then
+            header.TipAmount = header.SubtotalAmount
+        End If
+
+        ' The passer-by customer replaces the customer document only here. The SD checks above
+        ' used the order's customer, while fiscal validation, creation and loyalty use this one.
+        If passerbyCustomer.HayClienteDePaso Then
+            customerDocument = LoyaltyAccountFactory.CreateCustomerDocument(passerbyCustomer)
+        End If
+
+        Dim errorMessage As String
+
+        errorMessage = AppSettings.ValidateFiscalDocument(header, order, terminal, workDate, shiftNumber, customerDocument, isTest, Nothing, employee)
+        If errorMessage <> "" Then
+            _log.AnyadirMensaje("  Imposible facturar: Error en validación inicial del control fiscal.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Configuracion_Fiscal_No_Valida)
+        End If
+
+        Dim documentNumber As Decimal
+        Dim documentSeries = header.DocumentSeries
+
+        ' Reservation comes after every validation, so a rejected order never consumes a number.
+        ' numberReserved decides below whether the number is confirmed.
+        If Not ReserveDocumentNumber(documentSeries, workDate, documentNumber, numberReserved, _log) Then
+            _log.AnyadirMensaje("  Imposible facturar: Error obteniendo el número de documento.")
+            Return New InvoiceResult(InvoiceResult.ResultCode.Error_Obteniendo_Numero_Documento)
+        End If
+
+        If header.TipAmount <> 0 Then
+            header.ChangeAmount = header.TipAmount - header.SubtotalAmount
+        End If
+
+        ' Gift points are added before the document is created because CreateDocument reads the
+        ' order. The failure branch below subtracts the same amount so the order is left as it
+        ' was.
+        order.Header.Puntos_Regalo += header.DiscountAmount
+
+        Dim document = New DocumentoVenta(True, True, True, True, True, True, True, True)
+        errorMessage = document.CreateDocument(header, order, terminal, documentSeries, documentNumber, workDate, shiftNumber, customerDocument, isTest, Nothing, employee, 0D, 0D, 0D)
+        If errorMessage <> "" Then
+            _log.AnyadirMensaje(String.Format("  Imposible facturar: Error al crear el documento {0} ({1}).", documentNumber, errorMessage))
+            order.Header.Puntos_Regalo -= header.DiscountAmount
+            ' The reserved number is returned so the series has no gap. If that fails too, a
+            ' separate result code is returned, because the counter has skipped a number.
+            If Not ReleaseDocumentNumber(documentSeries, documentNumber, _log) Then
+                _log.AnyadirMensaje(String.Format("  Error retrocediendo el contador de documentos. Salto en {0}.", document.Header.Numero))
+                Return New InvoiceResult(InvoiceResult.ResultCode.Error_Retrocediendo_Contador)
+            End If
+            Return New InvoiceResult(InvoiceResult.ResultCode.Error_Creando_Documento)
+        End If
+
+        Dim loyaltyMessage As String
+
+        ' Ticket_0 documents neither earn points nor show an accumulated balance. The points added
+        ' are net of gift points, e.g. 30 earned minus 10 gift adds 20.
+        If header.DocumentType <> ModTiposTpv.TiposDocumento.Ticket_0 Then
+            If terminalConfig.HasLoyalty Then
+                If document.Header.Total_Puntos <> 0 OrElse document.Header.Total_Puntos_Regalo <> 0 Then
+                    loyaltyMessage = ""
+                    customerDocument.AddLoyaltyPoints(document.Header.Total_Puntos - document.Header.Total_Puntos_Regalo, workDate, document.Header.Terminal, loyaltyMessage)
+                End If
+            End If
+            document.Header.Puntos_Acumulados = customerDocument.GetAccumulatedPoints(String.Empty)
+        End If
+
+        ' Invoicing is blocked only when Ticket_0 came from the pending or weblink series rule.
+        If document.Header.Tipo = ModTiposTpv.TiposDocumento.Ticket_0 Then
+            If isTicketZero Then
+                document.Header.FacturacionBloqueada = True
+            End If
+        End If
+
+
+        document.Header.CadenaBalanzaBDP = ""
+
+
+        If order.HasLoyalty Then
+            ' The document already exists at this point. Provider failures and exceptions are only
+            ' logged and do not stop the invoice.
+            Try
+                Dim provider = LoyaltyService.GetProvider()
+                _log.AnyadirMensaje(String.Format("  Enviando factura {0} a fidelización {1}...", document.Header.Numero_Documento, provider.ProviderCode))
+
+
+                Dim coupons = order.GetCoupons()
+                Dim sendResult = provider.SendInvoice(CInt(employee), $"Empleado {employee}", document, order.LoyaltyCard, coupons)
+
+
+                If Not sendResult.Item1 Then
+                    _log.AnyadirMensaje(String.Format("  Error enviando la factura {0} a fidelización {1}: {2}", document.Header.Numero_Documento, provider.ProviderCode, sendResult.Item2))
+                End If
+
+            Catch ex As Exception
+                _log.AnyadirMensaje(String.Format("  Excepción enviando la factura {0} a fidelización: {1}", document.Header.Numero_Documento, ex.Message))
+            End Try
+        End If
+
+        Dim finalizeResult = FinalizeDocument(document, Nothing, 0D, 0D, 0D, _log)
+        If finalizeResult IsNot Nothing Then
+            Return finalizeResult
+        End If
+
+        ' This runs only after FinalizeDocument succeeded; an early return above leaves the number
+        ' unconfirmed.
+        If numberReserved Then
+            document.ConfirmNumber()
+
+        End If
+
+        customerDocument.LinkDocument(document)
+
+        If header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Imprimir Then
+            ' The status is read but not acted on, so printing, sending or publishing does not
+            ' change the result.
+            _productCatalogState.PrintDocument(document, terminal).GetStatus()
+        End If
+
+        _productCatalogState.SendDocument(document, terminal, customerDocument, email).GetStatus()
+
+        _catalogHolder.PublishDocument(document).GetStatus()
+
+        ' Only table orders hold a table to free.
+        If order.Header.Tipo = ModTiposTpv.TiposComanda.Mesa Then
+            CapaDatos_Gestion.TableManager.ReleaseTable(order.Header.Salon_Barra, order.Header.Numero_Referencia, False)
+        End If
+
+        OrderHistory.RegisterInvoice(order, document.Header.Numero_Documento, document.Header.Serie, document.Header.Numero)
+
+        _priceCatalog.CloseOrder(order, terminal)
+
+        CloseKitchenOrder(CType(order.Header.Tipo, TiposComanda), order.Header.Num_Comanda_Cocina, terminalConfig)
+
+        _log.AnyadirMensaje(String.Format("Documento {0} generado correctamente.", document.Header.Numero_Documento))
+
+        Return New InvoiceResult(document)
+
+    End Function
+
+#End Region
+
+End Class

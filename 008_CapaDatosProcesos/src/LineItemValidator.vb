@@ -1,0 +1,349 @@
+Option Strict On
+Option Explicit On
+
+Imports CapaDatos
+Imports CapaDatos_Stocks.DsStock
+Imports CapaUtil
+Imports Traducs.Traducs
+
+Partial Public Class LineItemValidator
+    Inherits zMantenimiento
+
+    ''' <summary>
+    ''' Only validation step 1 does anything. Errors come back either through sErr or through
+    ''' ActivaError after a PuedoValidar check that carries the message.
+    ''' </summary>
+    Protected Overrides Sub ValidarCampoLineas(ByVal PasoValidacion As Integer, ByRef col As DataColumn, ByRef row As DataRow, ByRef oV As Object, ByRef sErr As String)
+
+        ' This stays False unless the edited column is Cod_Articulo, so Desglose is only rewritten
+        ' when the article changes.
+        Dim bArtEscandallado = False
+
+        If PasoValidacion = 1 Then
+
+            ' A new line takes the form's Almacen only when it has none, so a warehouse already on
+            ' the line is kept.
+            If col.ColumnName = "Linea" AndAlso CType(row, DsMovimientos.LineasFacturasRow).IsNull("Almacen") Then
+                CType(row, DsMovimientos.LineasFacturasRow).Almacen = Almacen
+            End If
+
+            If col.ColumnName = "Coeficiente" Then
+                If CType(row, DsMovimientos.LineasFacturasRow).Coeficiente <= 0 Then
+                    sErr = Traduc(5705) 'Debe ser mayor que cero
+                End If
+            End If
+
+            If col.ColumnName = "Cod_Articulo" Then
+                Dim oArt As New ArticuloMantenimiento(False, False, False, False, False, False, False, False, False, False, False)
+
+                Dim bInventariableOK As Boolean
+
+                ' An unknown article sets the error and leaves the line's article fields as they
+                ' were.
+                If Not oArt.Leer(CType(row, DsMovimientos.LineasFacturasRow).Cod_Articulo) Then
+                    sErr = Traduc(4360)
+                Else
+                    CType(row, DsMovimientos.LineasFacturasRow).PMC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).PMC
+                    CType(row, DsMovimientos.LineasFacturasRow).UPC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).UPC
+
+                    ' Taken together, these three rules reject an article only when it is neither
+                    ' inventoriable nor composite.
+                    bInventariableOK = False
+                    If Not CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Escandallado And CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Inventariable Then bInventariableOK = True
+                    If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Inventariable And oArt.TieneParteVariable Then bInventariableOK = True
+                    If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Escandallado Then bInventariableOK = True
+
+                    If bInventariableOK = False Then
+                        sErr = Traduc(8729)
+                    End If
+
+                    ' Only a composite article with no variable part that is not inventoriable is
+                    ' marked for breakdown.
+                    If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Escandallado And Not oArt.TieneParteVariable And Not CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Inventariable Then bArtEscandallado = True
+                    ' This is assigned after the inventoriable check, so for an inactive article
+                    ' this message replaces that one.
+                    If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Articulo_Inactivo Then sErr = Traduc(14890) 'Artículo inactivo
+
+                    CType(row, DsMovimientos.LineasFacturasRow).Desglose = bArtEscandallado
+                    CType(row, DsMovimientos.LineasFacturasRow).Articulo_TyC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_TyC
+                    CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_Con_Num_Serie
+                    ' Both branches clear Lote and Uds_Lote_Trazabilidad, so changing the article
+                    ' always drops any batch already entered.
+                    If CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_Trazabilidad Then
+                        CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad = True
+                        CType(row, DsMovimientos.LineasFacturasRow).Lote = ""
+                        CType(row, DsMovimientos.LineasFacturasRow).Uds_Lote_Trazabilidad = 0
+                    Else
+                        CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad = False
+                        CType(row, DsMovimientos.LineasFacturasRow).Lote = ""
+                        CType(row, DsMovimientos.LineasFacturasRow).Uds_Lote_Trazabilidad = 0
+                    End If
+                End If
+            End If
+
+
+            If AppState.AppSettings.Activar_Trazabilidad Then
+                ' A traceable article must carry a batch, and a non-traceable one must carry none.
+                If PuedoValidar(row, col, Traduc(5700), "Articulo_Trazabilidad", "Lote") Then
+                    If CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad Then
+                        If CType(row, DsMovimientos.LineasFacturasRow).Lote = "" Then ActivaError("")
+                    End If
+                End If
+                If PuedoValidar(row, col, Traduc(5712), "Articulo_Trazabilidad", "Lote") Then
+                    If Not CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad Then
+                        If CType(row, DsMovimientos.LineasFacturasRow).Lote <> "" Then ActivaError("")
+                    End If
+                End If
+                'para evitar que se repita crear dataline la validación
+                If PuedoValidar(row, col, "[1] ", "Cod_Articulo", "Lote", "Articulo_Trazabilidad") Then
+                    If CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad Then
+                        If CType(row, DsMovimientos.LineasFacturasRow).Lote <> "" Then
+                            ' An empty batch is not looked up here because the first rule above
+                            ' already rejects it.
+                            If TraceabilityChecker.BuscarLoteEnMemoria(CType(row, DsMovimientos.LineasFacturasRow).Cod_Articulo, CType(row, DsMovimientos.LineasFacturasRow).Lote) = False Then
+                                ActivaError(Traduc(22435)) 'lote solicitado no está actualizado en el cache de lecturas
+                            End If
+                        End If
+                    End If
+                End If
+            End If
+
+            If AppState.AppSettings.Activar_NumerosDeSerie Then
+                ' A serial-numbered article moves exactly one unit per line, either in (1) or out
+                ' (-1).
+                If PuedoValidar(row, col, Traduc(8682), "Articulo_NSerie", "UdsCoef") AndAlso CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie AndAlso CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> 1 AndAlso CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> -1 Then ActivaError("") 'Si el artículo requiere núm. de serie el coef. debe ser uno
+                If PuedoValidar(row, col, Traduc(5715), "Articulo_NSerie", "N_Serie") Then
+                    If Not CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie AndAlso CType(row, DsMovimientos.LineasFacturasRow).N_Serie <> "" Then
+                        ActivaError("") 'Este artículo no acepta número de serie
+                    End If
+                End If
+                If PuedoValidar(row, col, Traduc(8683), "Articulo_NSerie", "N_Serie") Then
+                    If CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie AndAlso CType(row, DsMovimientos.LineasFacturasRow).N_Serie = "" Then
+                        ActivaError("") 'Este artículo requiere un número de serie
+                    End If
+                End If
+
+                If PuedoValidar(row, col, "[2] ", "Cod_Articulo", "N_Serie", "UdsCoef", "Articulo_NSerie") Then
+                    If CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie Then
+                        ' The full serial-number check is left to SerialNumberValidator, and any
+                        ' message it returns is raised as is.
+                        Dim sMensaje As String = SerialNumberValidator.ValidarNumeroSerie(CType(row, DataRow), False)
+                        If sMensaje <> "" Then
+                            ActivaError(sMensaje)
+                        End If
+                    End If
+                End If
+            End If
+
+            If AppConfiguration.IsPackageFeatureEnabled() Then
+                If PuedoValidar(row, col, Traduc(5709), "Articulo_TyC", "UdsCoef") Then
+                    ' For TyC articles the units must be whole. Convert.ToInt32 rounds, so 2.5
+                    ' becomes 2, the values differ and the error is set. Values outside the Int32
+                    ' range throw OverflowException instead.
+                    If CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> 0 AndAlso CType(row, DsMovimientos.LineasFacturasRow).Articulo_TyC Then
+                        If CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> Convert.ToInt32(CType(row, DsMovimientos.LineasFacturasRow).UdsCoef) Then
+                            sErr = Traduc(5709)
+                        End If
+                        ' sErr may already hold an error from earlier in this call, and in that
+                        ' case ComprobarNumCompra is skipped.
+                        If sErr = "" Then
+                            ComprobarNumCompra(CType(row, DsMovimientos.LineasFacturasRow), Nothing)
+                        End If
+                    End If
+                End If
+            End If
+        End If
+    End Sub
+
+
+    ''' <summary>
+    ''' Breaks Coeficiente units of an article into rows of article code and total units, two levels
+    ''' deep at most. Codes that need a batch or a serial number are appended to ltlote and
+    ''' ltNumserie, which must not be Nothing.
+    ''' </summary>
+    Private Function GenerarDesgloseEscandallo(ByVal CodArtContable As Decimal, ByVal Coeficiente As Decimal, ByRef bArtEscandallado As Boolean, ByVal ltlote As List(Of Decimal), ByVal ltNumserie As List(Of Decimal)) As DTDesgloseDataTable
+
+        Dim DtDesglose As New DTDesgloseDataTable
+        Dim nuevaFila As DTDesgloseRow
+        Dim linEscandallo As DsArticulos.Articulos_EscandallosRow
+        Dim linEscandallo2 As DsArticulos.Articulos_EscandallosRow
+
+        Dim oArtContable As New ArticuloMantenimiento(True, False, False, False, False, False, False, False, False, False, False)
+        Dim oArtitmen As New ArticuloMantenimiento(True, False, False, False, False, False, False, False, False, False, False)
+        Dim oArtItems As New ArticuloMantenimiento(True, False, False, False, False, False, False, False, False, False, False)
+        Dim UdsArtCont As Decimal
+
+        Dim i As Integer
+
+        Dim UdsArea_L1 As Decimal
+        Dim UdsArtItems_L1 As Decimal
+        Dim UdsArea_L2 As Decimal
+        Dim UdsArtItems_L2 As Decimal
+        Dim UdsFija_L3 As Decimal
+
+        Dim nuevoTotal As Decimal
+
+        Dim PMC_L1 As Decimal
+        Dim UPC_L1 As Decimal
+        Dim PMC_L2 As Decimal
+        Dim UPC_L2 As Decimal
+
+        Dim EsLineaPadre2 As Boolean
+        Dim EsLineaItems2 As Boolean
+
+        EsLineaPadre2 = True
+        EsLineaItems2 = True
+
+        bArtEscandallado = False
+
+        'Calcula las unidades totales de cada artículo item referentes al padre. 
+        UdsArtCont = CodArtContable
+        ' An unknown article returns an empty table and leaves bArtEscandallado False.
+        If Not oArtContable.Leer(UdsArtCont) Then
+
+            Return DtDesglose
+
+        Else
+            ' An inventoriable article is not broken down. It returns a single row numbered 1
+            ' whose units equal Coeficiente.
+            If oArtContable.Cabecera.Es_Inventariable Then
+                If oArtContable.Cabecera.Articulo_Trazabilidad Then
+                    ' Here codes are added without a duplicate check, unlike the component codes
+                    ' below.
+                    ltlote.Add(CodArtContable)
+                End If
+                If oArtContable.Cabecera.Articulo_Con_Num_Serie Then
+                    ltNumserie.Add(CodArtContable)
+                End If
+                nuevaFila = DtDesglose.NewDTDesgloseRow
+                nuevaFila.Numero = 1
+                nuevaFila.CodArticulo = CodArtContable
+                nuevaFila.Precio = oArtContable.Cabecera.PMC
+                nuevaFila.Total = oArtContable.Cabecera.UPC
+                nuevaFila.UdsTotales = Coeficiente
+                DtDesglose.AddDTDesgloseRow(nuevaFila)
+
+                Return DtDesglose
+            Else
+
+                bArtEscandallado = True
+
+                i = 0
+                ' Components that cannot be read are skipped and get no row number.
+                For Each linEscandallo In oArtContable.Lin(1).Select
+                    If oArtitmen.Leer(linEscandallo.Articulo) Then
+                        EsLineaPadre2 = True
+                        ' A component with an escandallo but no lines, or with no escandallo and
+                        ' not inventoriable, gets no row.
+                        If oArtitmen.TieneEscandallo AndAlso oArtitmen.Lin(1).Rows.Count = 0 Then
+                            EsLineaPadre2 = False
+                        End If
+                        If oArtitmen.TieneEscandallo = False AndAlso oArtitmen.Cabecera.Es_Inventariable = False Then 'articulos no pueden ser a la vez almacenable y escandallado
+                            EsLineaPadre2 = False
+                        End If
+                        'Si artitmen es un escandallado, desglosamos el escandallo en lineas, si tiene trazabilidad
+                        'añadimos cada tipo de artitmen al conjunto necesario para comprobar la trazabilidad
+                        If EsLineaPadre2 Then
+                            'Si artitmen es un escandallado, desglosamos el escandallo en lineas
+                            If oArtitmen.TieneEscandallo And oArtitmen.TieneParteVariable = False And oArtitmen.Cabecera.Es_Inventariable = False Then 'Si es un artículo escandallado
+                                For Each linEscandallo2 In oArtitmen.Lin(1).Select
+                                    If oArtItems.Leer(linEscandallo2.Articulo) Then
+                                        EsLineaItems2 = True
+                                        ' Si artitems es un escandallo sin items, solo lo podemos meter cuando se venda, no cuando se compre
+                                        If oArtItems.TieneEscandallo AndAlso oArtItems.Lin(1).Rows.Count = 0 Then
+                                            EsLineaItems2 = False
+                                        End If
+                                        If EsLineaItems2 Then
+                                            ' Row numbers run on across both levels and count only
+                                            ' the rows actually added.
+                                            i = i + 1
+                                            nuevaFila = DtDesglose.NewDTDesgloseRow
+                                            nuevaFila.Numero = i
+                                            nuevaFila.CodArticulo = linEscandallo2.Articulo
+                                            UdsArea_L1 = Coeficiente
+                                            UdsArtItems_L1 = linEscandallo.Unidades
+                                            UdsArea_L2 = oArtContable.Cabecera.Uds_Escandalladas
+                                            UdsArtItems_L2 = oArtitmen.Cabecera.Uds_Escandalladas
+                                            ' From here PMC_L1 and UPC_L1 hold unit counts, not
+                                            ' prices.
+                                            PMC_L1 = linEscandallo2.Unidades
+                                            PMC_L2 = oArtItems.Cabecera.PMC
+                                            UPC_L2 = oArtItems.Cabecera.UPC
+                                            nuevaFila.Precio = PMC_L2
+                                            nuevaFila.Total = UPC_L2
+                                            ' Contains keeps each code at most once in each list.
+                                            If oArtItems.Cabecera.Articulo_Trazabilidad AndAlso Not ltlote.Contains(oArtItems.Cabecera.Codigo) Then ltlote.Add(oArtItems.Cabecera.Codigo)
+                                            If oArtItems.Cabecera.Articulo_Con_Num_Serie AndAlso Not ltNumserie.Contains(oArtItems.Cabecera.Codigo) Then ltNumserie.Add(oArtItems.Cabecera.Codigo)
+                                            If oArtItems.TieneParteFija = False Then
+                                                If UdsArea_L2 <> 0 And UdsArtItems_L2 <> 0 Then
+                                                    nuevoTotal = (UdsArea_L1 * UdsArtItems_L1 * PMC_L1) / (UdsArea_L2 * UdsArtItems_L2) 'Los precios vienen sin girar
+                                                Else
+                                                    nuevoTotal = 0
+                                                End If
+                                            Else
+                                                ' The fixed quantity is read from the first line of
+                                                ' the item's own escandallo.
+                                                UdsFija_L3 = CType(oArtItems.Lin(1).Rows(0), CapaDatos.DsArticulos.Articulos_EscandallosRow).Unidades
+                                                UPC_L1 = oArtItems.Cabecera.Uds_Escandalladas
+                                                If UdsArea_L2 <> 0 And UdsArtItems_L2 <> 0 And UPC_L1 <> 0 Then
+                                                    ' Example: 2*3*4*5/(1*2*10) = 6 with a fixed
+                                                    ' quantity of 5 and item Uds_Escandalladas 10. Any
+                                                    ' zero divisor yields 0.
+                                                    nuevoTotal = (UdsArea_L1 * UdsArtItems_L1 * PMC_L1 * UdsFija_L3) / (UdsArea_L2 * UdsArtItems_L2 * UPC_L1)
+                                                Else
+                                                    nuevoTotal = 0
+                                                End If
+                                            End If
+                                            nuevaFila.UdsTotales = nuevoTotal
+                                            DtDesglose.AddDTDesgloseRow(nuevaFila)
+                                        End If
+                                    End If
+                                Next
+                            Else
+                                'Si es un artículo estándar, solo metemos el padre
+                                i = i + 1
+                                nuevaFila = DtDesglose.NewDTDesgloseRow
+                                nuevaFila.Numero = i
+                                nuevaFila.CodArticulo = linEscandallo.Articulo
+                                UdsArea_L1 = Coeficiente
+                                UdsArtItems_L1 = linEscandallo.Unidades
+                                UdsArea_L2 = oArtContable.Cabecera.Uds_Escandalladas
+                                PMC_L2 = oArtitmen.Cabecera.PMC
+                                UPC_L2 = oArtitmen.Cabecera.UPC
+                                nuevaFila.Precio = PMC_L2
+                                nuevaFila.Total = UPC_L2
+                                If oArtitmen.Cabecera.Articulo_Trazabilidad AndAlso Not ltlote.Contains(oArtitmen.Cabecera.Codigo) Then ltlote.Add(oArtitmen.Cabecera.Codigo)
+                                If oArtitmen.Cabecera.Articulo_Con_Num_Serie AndAlso Not ltNumserie.Contains(oArtitmen.Cabecera.Codigo) Then ltNumserie.Add(oArtitmen.Cabecera.Codigo)
+                                If oArtitmen.TieneParteFija = False Then
+                                    If UdsArea_L2 <> 0 Then
+                                        nuevoTotal = (UdsArea_L1 * UdsArtItems_L1) / (UdsArea_L2) 'Los precios vienen sin girar
+                                    Else
+                                        nuevoTotal = 0
+                                    End If
+                                Else
+                                    ' UPC_L2 is reused as a divisor only after Total has been set
+                                    ' from it, so Total still holds the component's UPC.
+                                    linEscandallo2 = CType(oArtitmen.Lin(1).Rows(0), CapaDatos.DsArticulos.Articulos_EscandallosRow)
+                                    UPC_L1 = linEscandallo2.Unidades
+                                    UPC_L2 = oArtitmen.Cabecera.Uds_Escandalladas
+                                    If UdsArea_L2 <> 0 And UPC_L2 <> 0 Then
+                                        ' Example: 2*3*4/(6*2) = 2 with a fixed quantity of 4 and
+                                        ' component Uds_Escandalladas 2.
+                                        nuevoTotal = (UdsArea_L1 * UdsArtItems_L1 * UPC_L1) / (UdsArea_L2 * UPC_L2)
+                                    Else
+                                        nuevoTotal = 0
+                                    End If
+                                End If
+                                nuevaFila.UdsTotales = nuevoTotal
+                                DtDesglose.AddDTDesgloseRow(nuevaFila)
+                            End If
+                        End If
+                    End If
+                Next
+                Return DtDesglose
+            End If
+        End If
+    End Function
+
+
+End Class

@@ -1,0 +1,13 @@
+Imports CapaUtil
+
+Partial Public Class LockHolder
+    Implements IDisposable
+
+    ''' <summary>
+    ''' IDisposable owner of the locks below; callers are expected to dispose every instance.
+    ''' </summary>
+    Private _ownLock As zClsBloqueo                 'Bloqueo que tiene en exclusiva para si el controlador (para que no pueda crearlo 2 veces).
+    Private _entityLocks As List(Of zClsBloqueo)     'Bloqueos que tiene sobre los entes que controla.
+    Private _disposed As Boolean                     'Indica si el objeto ha sido ya liberado.
+
+End Class

@@ -1,0 +1,8 @@
+Partial Public Class LogWriter
+    Inherits LoggerBase
+
+    ''' <summary>
+    ''' Calling a member on it before it is assigned throws NullReferenceException.
+    ''' </summary>
+    Private _log As CapaUtil.ILog
+End Class

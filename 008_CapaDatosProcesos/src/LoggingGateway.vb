@@ -1,0 +1,19 @@
+Partial Public Class LoggingGateway : Implements IPaymentGateway
+
+    Private parentWindow As System.Windows.Forms.IWin32Window
+    Private gatewayConfig As CapaDatos.DsConfigPasarelaPago.Config_VisaPaylinkRow
+    Private printer As CapaDatos.DsImpresoras.ImpresorasRow
+    Private gatewayType As PaymentGatewayManager.TipoPasarela
+    Private log As CapaUtil.ILog
+    Private active As Boolean
+
+    ''' <summary>
+    ''' Write-only: the window is kept in parentWindow and cannot be read back through this
+    ''' property.
+    ''' </summary>
+    Public WriteOnly Property OwnerWindow As System.Windows.Forms.IWin32Window
+        Set(ByVal value As System.Windows.Forms.IWin32Window)
+            parentWindow = value
+        End Set
+    End Property
+End Class

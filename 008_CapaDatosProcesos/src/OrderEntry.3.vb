@@ -1,0 +1,675 @@
+Imports CapaDatos.DsDocumentos
+Imports CapaDatos.DsGuardarropaTPV
+Imports CapaUtil
+Imports CapaUtil.ModTiposTpv
+Imports Traducs.Traducs
+
+Partial Public Class OrderEntry
+
+    Private _saleCompleted As DocumentTotalsHandler
+    Private _saleLineAdded As DocumentNumberedHandler
+
+#Region " PAGO "
+
+    ''' <summary>
+    ''' Issues a credit note for a paid sale. Returns False when a check fails, the user declines,
+    ''' or generation or saving fails. After the save, failures in later steps are only reported and
+    ''' True is returned.
+    ''' </summary>
+    Private Function IssueCreditNote(ByVal documento As DocumentoVenta) As Boolean
+
+        Dim impEntregado As Decimal
+        Dim impCambio As Decimal
+        Dim origenPuntos As Decimal
+        Dim PresupuestoSeriado As Boolean
+        Dim numeroReferencia As Decimal
+
+        Dim tipoDocumento As TiposDocumento = CType(documento.guc.Tipo, TiposDocumento)
+
+        Select Case tipoDocumento
+            Case TiposDocumento.Encargo
+                MessageBoxError(Traduc(9311), False, False)
+                Return False
+            Case TiposDocumento.Devolucion
+                MessageBoxError(Traduc(22183), False, False)
+                Return False
+        End Select
+
+        If documento.guc.Rectificada Then
+            MessageBoxError(Traduc(22712), False, False)
+            Return False
+        End If
+
+        If documento.guc.Abonado Then
+            MessageBoxError(Traduc(9320), False, False)
+            Return False
+        End If
+
+        If documento.guc.Total_Con_Propina > documento.bbca Then
+            MessageBoxError(Traduc(9321), False, False)
+            Return False
+        End If
+
+        If documento.guc.Total_Con_Propina < 0 Then
+            MessageBoxError(Traduc(21945), False, False)
+            Return False
+        End If
+
+        If Perifericos.HAL_Balanza.SoyBalanzaPC() AndAlso documento.bbce Then
+            MessageBoxError(Traduc(9322), False, False)
+            Return False
+        End If
+
+        If documento.guc.Num_Habitacion_Hotel.Trim <> "" Then
+            MessageBoxError(Traduc(9323), False, False)
+            Return False
+        End If
+
+        If documento.guc.Tipo = TiposDocumento.Transferencia Then
+            MessageBoxError(Traduc(9324), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Easypay, documento, 0D) > 0 Then
+            MessageBoxError(Traduc(9326), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Cheque, documento, 0D) > 0 Then
+            MessageBoxError(Traduc(9327), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Ecashd, documento, 0D) > 0 Then
+            MessageBoxError(Traduc(9328), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Dkv, documento, 0D) > 0 Then
+            MessageBoxError(Traduc(9329), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.TerminalEci, documento, 0D) > 0 Then
+            MessageBoxError("NO ES POSIBLE HACER EL ABONO DE UN DOCUMENTO COBRADO CON UN TERMINAL ECI.", False, False)
+            Return False
+        End If
+
+        If documento.bbcj Then
+            MessageBoxError(Traduc(9331), False, False)
+            Return False
+        End If
+
+        If DocumentLookup.fpz(documento.guc.Serie, documento.guc.Numero).Item1 Then
+            MessageBoxError(Traduc(22470), False, False)
+            Return False
+        End If
+
+        If PendingSpecialPayments(TiposFPEspeciales.PagoDiferido, documento) <> 0 Then
+            MessageBoxError(Traduc(14993), False, False)
+            Return False
+        End If
+
+        ' This confirmation comes only after every rejection check, so the user is never asked
+        ' about a document that will be refused.
+        If MessageBoxPregunta(String.Format(Traduc(9318), documento.guc.Numero_Documento), MessageBoxButtons.YesNo, DialogResult.Yes) <> DialogResult.Yes Then
+            Return False
+        End If
+
+        Dim cabecera As DocumentHeader = DocumentHeader.qcq(documento, _configuration)
+        Dim estadoTarjeta As CardPaymentService.CardTransactionState = CardPaymentService.CardTransactionState.None
+        Dim impAplicar As Decimal = 0
+        Dim impPagoTarjeta As Decimal = 0
+
+        ' impPagoTarjeta starts at zero, and the card balance update after generation runs only if
+        ' this call leaves it nonzero. estadoTarjeta and impAplicar are passed to the card handler
+        ' and to that same update.
+        If CountSpecialPayments(TiposFPEspeciales.Visa, documento, impPagoTarjeta) <> 0 Then
+
+            If zClsAplicacion.EstoyDesconectado Then
+                MessageBoxError(Traduc(9332), False, False)
+                Return False
+            End If
+
+            Dim CancelOperacionVisa As Boolean = True
+            ' The delegate is copied to a local before the null check so an unsubscribe in between
+            ' cannot cause a null invoke. CancelOperacionVisa starts True, so the credit note is
+            ' abandoned if no handler is attached or if the handler leaves it True.
+            Dim operacionTarjeta As CardOperationHandler = _cardOperationRequested
+            If operacionTarjeta IsNot Nothing Then
+                operacionTarjeta.Invoke(estadoTarjeta, impAplicar, 0D, CancelOperacionVisa, CardPaymentService.CardRequestKind.Refund, _configuration.TerminalSettings.Numero_Identificacion_Local)
+            End If
+
+            If CancelOperacionVisa Then
+                Return False
+            End If
+        End If
+
+        ' bbch and bbci each have their own warning, and a combined one is used when both hold. If
+        ' neither holds, no question is asked.
+        Dim MsgCliente As String = ""
+        If documento.bbch AndAlso documento.bbci Then
+            MsgCliente = Traduc(9333)
+        ElseIf documento.bbci Then
+            MsgCliente = Traduc(9334)
+        ElseIf documento.bbch Then
+            MsgCliente = Traduc(9335)
+        End If
+        If MsgCliente <> "" Then
+            MsgCliente = MsgCliente & vbCrLf & Traduc(4171)
+            If MessageBoxPregunta(MsgCliente, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, DialogResult.Yes) <> DialogResult.Yes Then
+                Return False
+            End If
+        End If
+
+        ' Serial numbers are collected now but registered only after the credit note has been
+        ' saved.
+        Dim listaSeries As New List(Of Decimal)
+        If Not CollectSerialNumbers(listaSeries, documento, False) Then
+            Return False
+        End If
+
+        Dim perchas As New PerchaDataTable
+
+        'Comprobamos si hay perchas asociadas al documento del día.
+        If documento.guc.Fecha = _sessionDate Then
+            perchas = CloakroomSettings.qql(documento.guc)
+            If perchas.Count > 0 Then
+                Dim PerchaMsg As String
+                Select Case tipoDocumento
+                    Case TiposDocumento.Factura
+                        PerchaMsg = Traduc(9306)
+                    Case TiposDocumento.Tiquet, TiposDocumento.RegistroCaja
+                        PerchaMsg = Traduc(9304)
+                    Case Else
+                        PerchaMsg = Traduc(9309)
+                End Select
+                PerchaMsg = PerchaMsg & Traduc(9336) & vbCrLf & Traduc(4171)
+                ' The default answer here is No.
+                If MessageBoxPregunta(PerchaMsg, MessageBoxButtons.YesNo, DialogResult.No) = DialogResult.No Then
+                    Return False
+                End If
+            End If
+        End If
+
+        ' An empty result from qfw keeps the original series. Moving to another series is allowed
+        ' only if qhp accepts the header's series.
+        Dim serieFinal As String = ConfigContext.qfw(documento.guc.IVA_Incluido)
+        If serieFinal = "" Then
+            serieFinal = documento.guc.Serie
+        End If
+
+        If serieFinal <> documento.guc.Serie AndAlso Not ConfigContext.qhp(cabecera.DocumentSeries) Then
+            MessageBoxError(String.Format(Traduc(21946), cabecera.DocumentSeries), False, False)
+            Return False
+        End If
+
+        If Not ValidateCreditSeries(documento, serieFinal) Then
+            MessageBoxError(String.Format(Traduc(9384), _configuration.TerminalDescription), False, False)
+            Return False
+        End If
+
+        Dim motivo As String = ""
+        If Not RequestReason(1, motivo) Then
+            Return False
+        End If
+
+        Dim referenciaNumero As String = ""
+        ' A reference number is reserved only for external card or EasyGoBand payments. Otherwise
+        ' ValidateCreditHeader receives an empty reference.
+        If cabecera.qcq(TiposFPEspeciales.TarjetaExterna) OrElse cabecera.qcq(TiposFPEspeciales.EasyGoBand) Then
+            If Not ReserveReferenceNumber(serieFinal, tipoDocumento = TiposDocumento.Encargo, numeroReferencia) Then
+                Return False
+            End If
+            referenciaNumero = DocumentoVenta.gyo(serieFinal, numeroReferencia)
+        End If
+
+        If Not ValidateCreditLines(documento) Then
+            Return False
+        End If
+
+        If Not ValidateCreditStock(documento) Then
+            Return False
+        End If
+
+        If Not ValidateCreditHeader(documento, cabecera, referenciaNumero) Then
+            Return False
+        End If
+
+        If Not CalculateCreditAmounts(cabecera, impEntregado, impCambio, origenPuntos) Then
+            Return False
+        End If
+
+        Dim NumeroPresupuesto As Decimal = 0
+        ' The number is reserved only after every check and the amount calculation have passed. If
+        ' generation fails, the number is released again, and a failed release is reported with
+        ' the number so it can be traced.
+        If Not ReserveDocumentNumber(serieFinal, cabecera.DocumentType = TiposDocumento.Encargo, NumeroPresupuesto, PresupuestoSeriado, False) Then
+            Return False
+        End If
+
+        Dim abono As New DocumentoVenta(True, True, True, True, True, True, True, True)
+        Dim errorAbono As String = abono.GenerarAbonoConPagos(documento, cabecera.Lines, serieFinal, NumeroPresupuesto, _sessionDate, TerminalId, motivo, CashDesk.Codigo, impEntregado, impCambio, origenPuntos)
+        If errorAbono <> "" Then
+            MessageBoxError(errorAbono, False, False)
+            Dim errorLiberar As String = ""
+            If Not ReleaseDocumentNumber(serieFinal, NumeroPresupuesto, errorLiberar) Then
+                MessageBoxError(String.Format(Traduc(22563), NumeroPresupuesto) & vbCrLf & errorLiberar, False, False)
+            End If
+            Return False
+        End If
+
+        ' The drawer opens at most once, on the first payment whose method rlo accepts. It does
+        ' not open at all when atfe is set and the credit note totals zero.
+        If Not (AppConfig.SessionSettings.atfe And abono.guc.Total_Con_Propina = 0) Then
+            For Each rowPago As Documentos_PagosRow In abono.Lin(8).Select()
+                If _configuration.rlo(rowPago.Forma_Pago) Then
+                    Dim sesion As New CashierSession(abono, Me)
+                    OpenCashDrawer(True, sesion)
+                    Exit For
+                End If
+            Next
+        End If
+
+        If _configuration.HasLoyalty Then
+            If Loyalty.ProviderKind = LoyaltyProviderBase.ProviderMode.DojoCloud Then
+                If Not String.IsNullOrWhiteSpace(abono.guc.LoyaltyClientId) Then
+                    ' The task is not awaited, so the credit note goes on whatever the outcome of
+                    ' the cloud points update.
+                    Task.WhenAll(New Task(Of (Boolean, String))() {Loyalty.Settings.fwb(abono.guc.Total_Con_Propina, CInt(abono.guc.Total_Puntos), abono.guc.LoyaltyClientId)})
+                End If
+            ElseIf abono.guc.Codigo_Cliente > 0 Then
+                ' Delivery customers go through ClientEditor and the rest through
+                ' CustomerMaintenance. Both paths run the same steps.
+                If abono.guc.Servicio_Domicilio Then
+                    Dim Cliente As ClientEditor = ClientEditor.blal(abono.guc.Codigo_Cliente)
+                    If Cliente IsNot Nothing AndAlso Cliente.HayDatos() Then
+                        If abono.guc.Total_Puntos <> 0 OrElse abono.guc.Total_Puntos_Regalo <> 0 Then
+                            Dim errPuntos As String = ""
+                            ' The points sent are Total_Puntos minus Total_Puntos_Regalo, so 120
+                            ' and 20 give 100. A failure is reported but does not stop the credit
+                            ' note, and Puntos_Acumulados is read back either way.
+                            If Not ClientEditor.agol(Cliente.agok.Codigo, abono.guc.Total_Puntos - abono.guc.Total_Puntos_Regalo, _sessionDate, abono.guc.Terminal, errPuntos) Then
+                                MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
+                            End If
+                        End If
+                        abono.guc.Puntos_Acumulados = ClientEditor.agol(Cliente.agok.Codigo, String.Empty)
+                    End If
+                Else
+                    Dim Cliente As CustomerMaintenance = CustomerMaintenance.agla(abono.guc.Codigo_Cliente)
+                    If Cliente IsNot Nothing AndAlso Cliente.HayDatos() Then
+                        If abono.guc.Total_Puntos <> 0 OrElse abono.guc.Total_Puntos_Regalo <> 0 Then
+                            Dim errPuntos As String = ""
+                            If Not CustomerMaintenance.agju(Cliente.aghr.Codigo, abono.guc.Total_Puntos - abono.guc.Total_Puntos_Regalo, _sessionDate, abono.guc.Terminal, errPuntos) Then
+                                MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
+                            End If
+                        End If
+                        abono.guc.Puntos_Acumulados = CustomerMaintenance.agjs(Cliente.aghr.Codigo, String.Empty)
+                    End If
+                End If
+            End If
+        End If
+
+        'Saldo Monedero
+        If impPagoTarjeta <> 0 Then
+            abono.guc.Saldo_Tarjeta = CardPaymentService.ajyq(estadoTarjeta, impAplicar, impPagoTarjeta, _sessionDate, abono.guc.Terminal, documento.guc)
+        End If
+
+        ' The field is cleared first so it stays empty unless the scale importer accepts this
+        ' credit note.
+        abono.guc.CadenaBalanzaBDP = ""
+
+        If _scaleBarcodeSender IsNot Nothing AndAlso _scaleBarcodeSender.pth(abono) Then
+            ' Example: TotalTax 12, credit note number 345 and terminal 7 give "12" & "000345" &
+            ' "000007" & "0" = "120003450000070". PadLeft does not shorten values longer than six
+            ' digits.
+            abono.guc.CadenaBalanzaBDP = _scaleBarcodeSender.TotalTax.ToString() & abono.guc.Numero.ToString().PadLeft(6, "0"c) & abono.guc.Terminal.ToString().PadLeft(6, "0"c) & "0"
+        End If
+
+        abono.guc.Inet_Ticket = 0
+        abono.guc.Inet_Clave = ""
+        abono.guc.Inet_Minutos = 0
+        abono.guc.Inet_Usuario = ""
+
+        Dim errorGrabar As String = SaveCreditDocument(abono, Nothing, impEntregado, impCambio, origenPuntos)
+        If errorGrabar <> "" Then
+            MessageBoxError(errorGrabar, False, False)
+            Return False
+        End If
+
+        ' This is reached only after a successful save.
+        documento.gwq()
+
+        If listaSeries.Count > 0 Then
+            SerialNumberRegistry.qit(listaSeries)
+        End If
+
+        PerchaWriter.qql(perchas)
+
+        'Si falla el control fiscal se informa pero no se detiene el proceso.
+        Dim rsp As String = ""
+        If Not Global.TicketPrinter.ahgt(abono, documento, _configuration, rsp) Then
+            ShowNotice(Traduc(16138) & vbCrLf & vbCrLf & rsp, False)
+        End If
+
+        TicketPrinter.agzx(abono.guc.Tipo, abono.guc.Total_Con_Propina, abono.guc.Cambio)
+
+        If PresupuestoSeriado Then
+            abono.gwp()
+        End If
+
+        DocumentLedger.ppc(abono)
+
+        Dim tipoAbono As TiposDocumento = CType(abono.guc.Tipo, TiposDocumento)
+        Dim numeroAbono As Integer = CInt(abono.guc.Numero)
+        ' _lastSale is filled before _saleLineAdded is raised, since that handler receives its
+        ' series, number and net.
+        _lastSale._documentType = tipoAbono
+        _lastSale._series = abono.guc.Serie
+        _lastSale._number = numeroAbono
+        _lastSale._withholding = abono.guc.Terminal
+        _lastSale._net = abono.guc.Total_Con_Propina
+        _lastSale._vat = abono.guc.Importe_Entregado
+        _lastSale._surcharge = abono.guc.Cambio
+        _lastSale._gross = abono.guc.Numero_Articulos
+
+        Dim lineaVenta As DocumentNumberedHandler = _saleLineAdded
+        If lineaVenta IsNot Nothing Then
+            lineaVenta.Invoke(_lastSale._series, _lastSale._number, _lastSale._net)
+        End If
+
+        ExtraLines = New List(Of DocumentTotals)
+
+        ' Printing is skipped when atff is set and the total is zero. Tickets and cash register
+        ' entries print only if the terminal prints tickets or the user agrees (default No). Other
+        ' types always print.
+        If Not (AppConfig.enj.atff And abono.guc.Total_Con_Propina = 0) Then
+            If tipoAbono = TiposDocumento.Tiquet OrElse tipoAbono = TiposDocumento.RegistroCaja Then
+                If _configuration.TerminalSettings.Imprimir_Ticket OrElse MessageBoxPregunta(Traduc(13257), MessageBoxButtons.YesNo, DialogResult.No) = DialogResult.Yes Then
+                    PrintDocument(abono, True, False, False, False, False, False, False)
+                End If
+            Else
+                PrintDocument(abono, True, False, False, False, False, False, False)
+            End If
+        End If
+
+        RegisterDocumentMovements(abono)
+
+        SendDocuments(New DocumentoVenta() {abono})
+
+        If LocalRegister IsNot Nothing Then
+            Dim stmsg As String = ""
+            ' A fiscal register failure is shown, but the credit note still counts as done.
+            If Not LocalRegister.agwv(abono.guc.Serie, abono.guc.Numero, abono.guc.Tipo, stmsg) Then
+                MessageBoxError(stmsg, False, False)
+            End If
+        End If
+
+        UpdateWebStatus(abono)
+
+        RefreshPendingItems()
+
+        ' Gift documents produce no cashier notices.
+        If Not abono.guc.Regalo Then
+            CashierNotices.pqw(CType(abono.Lin(8), Documentos_PagosDataTable), _configuration, False)
+        End If
+
+        RefreshScreen()
+
+        Dim ventaTerminada As DocumentTotalsHandler = _saleCompleted
+        If ventaTerminada IsNot Nothing Then
+            ventaTerminada.Invoke(CType(abono.guc.Tipo, TiposDocumento), abono.guc.Total_Con_Propina, abono.guc.Importe_Entregado, abono.guc.Cambio, abono.guc.Numero_Articulos)
+        End If
+
+        ScaleLock.BalanzaPC_Desbloquear(False)
+
+        Return True
+
+    End Function
+
+    ''' <summary>
+    ''' Rewrites the payments of an existing sale in place, without issuing a new document. Returns
+    ''' False when a check fails or the distributor is abandoned. Otherwise the document is saved
+    ''' and True is returned.
+    ''' </summary>
+    Private Function ReassignPayments(ByVal documento As DocumentoVenta) As Boolean
+
+        Dim puntosNuevos As Decimal = 0
+        Dim puntosAnteriores As Decimal = 0
+
+        If documento.guc.Turno <> TerminalId Then
+            MessageBoxError(Traduc(9406), False, False)
+            Return False
+        End If
+
+        If documento.guc.Total_Con_Propina > documento.bbca Then
+            MessageBoxError(Traduc(9408), False, False)
+            Return False
+        End If
+
+        If documento.gut(_sessionDate) Then
+            MessageBoxError(Traduc(9410), False, False)
+            Return False
+        End If
+
+        If documento.guu(TerminalNumber) Then
+            MessageBoxError(Traduc(9411), False, False)
+            Return False
+        End If
+
+        If documento.guc.Regalo Then
+            MessageBoxError(Traduc(9412), False, False)
+            Return False
+        End If
+
+        ' Documents other than tickets and cash register entries can be redistributed only when
+        ' they have no customer.
+        If documento.guc.Tipo <> TiposDocumento.Tiquet AndAlso documento.guc.Tipo <> TiposDocumento.RegistroCaja AndAlso documento.guc.Codigo_Cliente <> 0 Then
+            MessageBoxError(Traduc(9413), False, False)
+            Return False
+        End If
+
+        If documento.guc.Codigo_Cliente <> 0 AndAlso documento.bbcb Then
+            MessageBoxError(Traduc(21115), False, False)
+            Return False
+        End If
+
+        If documento.guc.Num_Habitacion_Hotel.Trim <> "" Then
+            MessageBoxError(Traduc(9407), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Easypay, documento, 0D) > 0 Then
+            MessageBoxError(Traduc(9414), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Cheque, documento, 0D) > 0 Then
+            MessageBoxError(Traduc(9415), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Ecashd, documento, 0D) > 0 Then
+            MessageBoxError(Traduc(9416), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Dkv, documento, 0D) > 0 Then
+            MessageBoxError(Traduc(9418), False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.EasyGoBand, documento, 0D) > 0 Then
+            MessageBoxError("NO ES POSIBLE EFECTUAR LA TRANSFERENCIA DE UNA FACTURA PAGADA CON EASYGOBAND.", False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.TerminalEci, documento, 0D) > 0 Then
+            MessageBoxError("NO ES POSIBLE EFECTUAR LA TRANSFERENCIA DE UNA FACTURA PAGADA CON EL TERMINAL ECI.", False, False)
+            Return False
+        End If
+
+        If CountSpecialPayments(TiposFPEspeciales.Visa, documento, 0D) > 0 AndAlso zClsAplicacion.EstoyDesconectado Then
+            MessageBoxError(Traduc(9419), False, False)
+            Return False
+        End If
+
+        If documento.gup(_configuration.PaymentMethod9.Codigo, 0D) <> 0 AndAlso MessageBoxPregunta(Traduc(17629) & vbCrLf & vbCrLf & Traduc(4171), MessageBoxButtons.YesNo, DialogResult.Yes) <> DialogResult.Yes Then
+            Return False
+        End If
+
+        ' cuentaPuntos is set on every branch. A Codigo_Cliente of 0 or less gets an anonymous
+        ' account.
+        Dim cuentaPuntos As SalesDocumentBase
+        If documento.guc.Codigo_Cliente <= 0 Then
+            cuentaPuntos = New AnonymousLoyaltyAccount()
+        ElseIf Not documento.guc.Servicio_Domicilio Then
+            cuentaPuntos = LoyaltyAccountFactory.xwn(documento.guc.Codigo_Cliente)
+        Else
+            cuentaPuntos = LoyaltyAccountFactory.xwo(documento.guc.Codigo_Cliente)
+        End If
+
+        ' copia holds the document as it was before gwk rewrites it. At the end, its payments
+        ' dated today go to pqz and the updated document's go to pqw, so both the old and the new
+        ' distribution reach the cashier notices.
+        Dim copia As New DocumentoVenta(True, True, True, True, True, True, True, True)
+        copia.Nuevo(New Object() {})
+        zDatos.CopiaMtoParaEditar(copia, documento)
+
+        Dim cabeceraOriginal As DocumentHeader = DocumentHeader.qcq(documento, _configuration)
+        Dim cabeceraNueva As DocumentHeader = DocumentHeader.qcq(cabeceraOriginal)
+        Dim distribuidor As New PaymentDistributor(BuildPaymentContext(documento, cuentaPuntos, CashDesk))
+
+        SetBusy(True)
+
+        Dim impEntregado As Decimal = 0
+        Dim impCambio As Decimal = 0
+        Dim origenPuntos As Decimal = 0
+
+        ' A True result from mbq abandons the change before gwk touches the document.
+        If distribuidor.mbq(cabeceraOriginal, cabeceraNueva) Then
+            Return False
+        End If
+
+        cabeceraNueva.TipAmount = distribuidor.bccj
+        cabeceraNueva.ChangeAmount = distribuidor.DueAmount
+        cabeceraNueva.ServiceCharge = distribuidor.MinimumAmount
+        cabeceraNueva.RoundingAmount = distribuidor.MaximumAmount
+        cabeceraNueva.SurchargeAmount = distribuidor.ChangeDue
+
+        If cabeceraNueva.SurchargeAmount <> 0 Then
+            puntosNuevos = AmountToPoints(cabeceraNueva.SurchargeAmount)
+        End If
+
+        If cabeceraOriginal.SurchargeAmount <> 0 Then
+            puntosAnteriores = AmountToPoints(cabeceraOriginal.SurchargeAmount)
+        End If
+
+        cabeceraNueva.IsReadOnly = distribuidor.mbl()
+
+        documento.gwk(cabeceraNueva, copia, impEntregado, impCambio, origenPuntos)
+
+        ' Only the points tied to SurchargeAmount change. The old amount's points come off and the
+        ' new amount's go on, so 50 before and 30 after shifts the total by -20.
+        documento.guc.Total_Puntos_Regalo += puntosNuevos - puntosAnteriores
+        documento.guc.Importe_Pago_Puntos = cabeceraNueva.SurchargeAmount
+
+        ' DojoCloud accounts are not adjusted here. A failed adjustment is reported but does not
+        ' stop the redistribution.
+        If _configuration.HasLoyalty AndAlso Loyalty.ProviderKind <> LoyaltyProviderBase.ProviderMode.DojoCloud Then
+            ' This is computed after Total_Puntos_Regalo has been adjusted, so it is the net
+            ' change to send. Example: puntosAnteriores 50, Total_Puntos_Regalo 50 and
+            ' puntosNuevos 30 give Total_Puntos_Regalo 30 and a difference of 20.
+            Dim diferenciaPuntos As Decimal = puntosAnteriores - documento.guc.Total_Puntos_Regalo
+            If diferenciaPuntos <> 0 Then
+                Dim errPuntos As String = ""
+                If Not cuentaPuntos.__nea6f85dce4c5411b8b16e510(diferenciaPuntos, _sessionDate, documento.guc.Terminal, errPuntos) Then
+                    MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
+                End If
+            End If
+        End If
+
+        documento.guc.Puntos_Acumulados = cuentaPuntos.__n468cfd579bb11aeaba5d5100(String.Empty)
+        documento.guc.Saldo_Tarjeta = 0
+
+        Dim vales As New List(Of VoucherPayment)
+        Dim pagosExternos As New List(Of ExternalPayment)
+
+        ' Only payment rows with Estado 0 are handled. The loop runs after gwk, on the document as
+        ' it is about to be saved.
+        For Each pago As Documentos_PagosRow In documento.Lin(8).Select(String.Format("Estado = {0}", 0))
+            Dim vale As New VoucherPayment()
+            Dim tipoEspecial As TiposFPEspeciales = _configuration.rlb(pago.Forma_Pago, True)
+            Select Case tipoEspecial
+                Case TiposFPEspeciales.Visa
+                    CardPaymentService.ajyv(pago.MetaInfo, documento.guc.Serie, documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha)
+                    ' Saldo_Tarjeta was zeroed before the loop, so the first Visa payment sets the
+                    ' card balance and later ones leave it alone.
+                    If documento.guc.Saldo_Tarjeta = 0 Then
+                        documento.guc.Saldo_Tarjeta = CardPaymentService.ajyy(pago.MetaInfo)
+                    End If
+                Case TiposFPEspeciales.Cheque
+                    vale = VoucherPayment.rts(pago.MetaInfo)
+                    If vale.HayDatos() Then
+                        vale.rtt(documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha, documento.guc.Serie)
+                    End If
+                Case TiposFPEspeciales.Easypay
+                    Dim valeCliente As VoucherPayment = VoucherPayment.rts(pago.MetaInfo)
+                    If valeCliente.HayDatos() Then
+                        valeCliente.rts(documento.guc, vale)
+                        vales.Add(valeCliente)
+                    End If
+                Case TiposFPEspeciales.Ecashd
+                    ExternalPayment.qip(pago.MetaInfo, documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha, documento.guc.Serie)
+                Case TiposFPEspeciales.Dkv
+                    Dim pagoExterno As ExternalPayment = ExternalPayment.qip(pago.MetaInfo)
+                    If pagoExterno.HayDatos() Then
+                        pagosExternos.Add(pagoExterno)
+                    End If
+                Case TiposFPEspeciales.TarjetaExterna
+                    ' Only the first external card payment's IdPago is kept as the reference.
+                    If String.IsNullOrEmpty(documento.guc.Referencia_Visa) Then
+                        documento.guc.Referencia_Visa = pago.IdPago
+                    End If
+                ' Documents with a room number were refused at the start, so the first room charge
+                ' payment supplies the room that ChargeRoom uses after saving.
+                Case TiposFPEspeciales.CargoHabitacion
+                    If String.IsNullOrEmpty(documento.guc.Num_Habitacion_Hotel) Then
+                        documento.guc.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.bkcf(pago.MetaInfo).Item1
+                    End If
+            End Select
+        Next
+
+        If Notifier IsNot Nothing Then
+            Notifier.bkik()
+        End If
+
+        If ListRefresher IsNot Nothing Then
+            ListRefresher.abdc()
+        End If
+
+        ' The document is saved before the room charge, vouchers and external payments are
+        ' applied. A room charge error is shown as a notice and does not stop the method.
+        documento.Grabar(False, True, True, True)
+
+        Dim errorHabitacion As String = ChargeRoom(documento, documento.guc.Num_Habitacion_Hotel, distribuidor.mbi())
+        If errorHabitacion <> "" Then
+            ShowNotice(errorHabitacion, False)
+        End If
+
+        ApplyVoucherPayments(vales)
+        ApplyExternalPayments(pagosExternos)
+
+        ' Only payments whose Fecha_Pago equals the session date reach the cashier notices.
+        CashierNotices.pqz(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", SqlHelper.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), True)
+        CashierNotices.pqw(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", SqlHelper.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), False)
+
+        RefreshScreen()
+
+        Return True
+
+    End Function
+
+#End Region
+
+End Class

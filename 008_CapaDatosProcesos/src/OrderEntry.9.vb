@@ -1,0 +1,599 @@
+Imports CapaUtil.ModTiposTpv
+Imports CapaDatos
+Imports System.Windows.Forms
+
+Partial Public Class OrderEntry
+    Implements IDisposable
+    Implements CapaUtil.IEmisorMensajes
+    Implements CapaUtil.IProveedorDisenyosImpresion
+
+#Region "Declaraciones"
+    Private _cancelHandler As CancelHandler
+    Private _completedHandler As CompletedHandler2
+    Private _linesHandler As LineActionHandler
+    ''' <summary>
+    ''' Called with the offer's department code, its description and the offer units still unsold.
+    ''' </summary>
+    Private _stockUpdateHandler As AmountDescriptionHandler
+#End Region
+
+#Region "Funciones"
+
+    ''' <summary>
+    ''' Inicia la ejecución de una función del tpv por parte del usuario
+    ''' </summary>
+    ''' <param name="Func">Función del TPV que se va a ejecutar</param>
+    ''' <param name="ComandasSel">Colección con las líneas que el usuario haya seleccionado como proceso de la función del TPV que se va a ejecutar</param>
+    ''' <param name="ValorIN">En la ejecución interna se introduce directamente el valor de entrada</param>
+    ''' <remarks></remarks>
+    Public Sub ExecuteFunction(ByVal Func As FuncionesTpv, ByVal ComandasSel() As DsComandas.Comandas_LineasRow, Optional ByVal ValorIN As String = "", Optional ByRef ErrorGen As Boolean = False, Optional ByVal Forzar As Boolean = False, Optional ByVal UtilidadEspecial As UtilidadesEspecialesTpv = Nothing)
+
+        ' Func 0 does nothing. Only the refusal below sets ErrorGen. The checks that follow it
+        ' return silently with ErrorGen left False.
+        If Func <> 0 Then
+            ' While abrs and abru are both true, only 599, 1009, 1008, 503 and 502 get past this
+            ' point. Anything else is reported and flagged through ErrorGen.
+            If AppConfiguration.abrs() AndAlso AppConfiguration.abru() AndAlso Func <> 599 AndAlso Func <> 1009 AndAlso Func <> 1008 AndAlso Func <> 503 AndAlso Func <> 502 Then
+                MessageBoxError(Traducs.Traducs.Traduc(6075) & ": " & Traducs.Traducs.Traduc(20201), False, False)
+                ErrorGen = True
+                Return
+            End If
+            ' 1036 and 1070 are skipped without a message when their terminal setting is off.
+            If Func <> 1036 OrElse _configuration.TerminalSettings.Con_Suplementos Then
+                If Func <> 1070 OrElse _configuration.TerminalSettings.Con_Dto_Linea Then
+                    ' AndAlso binds tighter than OrElse. A function listed in CustomerDisplay.bdey
+                    ' is blocked, except 1032 while OfferManager.pva is 4.
+                    If OfferManager.pva = 4 AndAlso Func = 1032 OrElse (CustomerDisplay Is Nothing OrElse Not CustomerDisplay.bdey.Contains(Func)) Then
+                        If Forzar OrElse Not IsProcessing Then
+                            ' This is set before opc() and the permission check, so the early
+                            ' Return below must clear it again.
+                            IsProcessing = True
+                            opc()
+                            Dim Linea As DsComandas.Comandas_LineasRow = Nothing
+                            ' Handlers that take Linea see only the first selected row. An empty
+                            ' or Nothing selection gives Nothing.
+                            If ComandasSel IsNot Nothing AndAlso ComandasSel.Length > 0 Then
+                                Linea = ComandasSel(0)
+                            End If
+                            ' The second argument tells ppr whether any line is selected.
+                            If Not HandyManager.ppr(Func, Linea IsNot Nothing) Then
+                                MessageBoxError(Traducs.Traducs.Traduc(4933), False, False)
+                                IsProcessing = False
+                                ErrorGen = True
+                                Return
+                            End If
+                            Dim ValorOriginal As String
+                            ' While bazs is set, only 599 runs. Any other function shows a message
+                            ' and calls the cancel handler with True.
+                            If _tpvSession.bazn.bazs AndAlso Func <> 599 Then
+                                MessageBoxError(Traducs.Traducs.Traduc(16332), False, False)
+                                _cancelHandler?.Invoke(True)
+                            Else
+                                ' Kept unconverted for 1032, 1074 and 2001, which receive the
+                                ' value as typed.
+                                ValorOriginal = ValorIN
+                                ' Both "." and "," become the current culture's decimal separator,
+                                ' so either key works. With "," as the separator, "12.5" and
+                                ' "12,5" both reach handlers as "12,5". A grouping mark is turned
+                                ' into a decimal separator too, so values must be passed without
+                                ' one.
+                                ValorIN = ValorIN.Replace(".", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator).Replace(",", System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator)
+                                ' A Func with no Case falls through and only clears IsProcessing.
+                                Select Case Func
+                                    Case 1000
+                                        ocl()
+                                    Case 1001
+                                        ocm(ValorIN)
+                                    Case 1002
+                                        ocn(ValorIN)
+                                    Case 1003
+                                        oco(ValorIN, ComandasSel)
+                                    Case 1004
+                                        ocp(ValorIN)
+                                    Case 1005
+                                        ocq(ValorIN)
+                                    Case 1006
+                                        ocr(ValorIN)
+                                    Case 1007
+                                        ocs(ValorIN)
+                                    Case 1008
+                                        CancelLines(ComandasSel)
+                                    Case 1009
+                                        ocv()
+                                    Case 1010
+                                        ocw(ValorIN)
+                                    Case 1011
+                                        ocx(ValorIN)
+                                    Case 1012
+                                        ocy()
+                                    Case 1013
+                                        odb()
+                                    Case 1014
+                                        odc()
+                                    Case 1015
+                                        odd(ValorIN)
+                                    Case 1017
+                                        ode()
+                                    Case 1016
+                                        odi(ValorIN)
+                                    Case 1018
+                                        odk()
+                                    Case 1019
+                                        odl()
+                                    Case 1020
+                                        odn(ValorIN)
+                                    Case 1021
+                                        odo(ValorIN)
+                                    Case 1022
+                                        odp(ComandasSel)
+                                    Case 1023
+                                        odq(ValorIN, ComandasSel)
+                                    Case 1024
+                                        odr(ValorIN, Linea)
+                                    Case 1057
+                                        ods(Nothing)
+                                    Case 1058
+                                        odt(ValorIN, Linea)
+                                    Case 1059
+                                        odu(True, ValorIN, Linea)
+                                    Case 1060
+                                        odu(False, ValorIN, Linea)
+                                    Case 1025
+                                        odv(ValorIN, Linea)
+                                    Case 1026
+                                        odw(ComandasSel)
+                                    Case 1027
+                                        odx()
+                                    Case 1028
+                                        ody()
+                                    Case 1029
+                                        odz(Linea)
+                                    Case 1030
+                                        oea(ValorIN)
+                                    Case 1070
+                                        oeb(ValorIN, ComandasSel)
+                                    Case 1031
+                                        oec(ValorIN)
+                                    Case 1032
+                                        oef(ValorOriginal)
+                                    Case 1033
+                                        oeg(ValorIN)
+                                    Case 1034
+                                        oeh()
+                                    Case 1035
+                                        oei(Linea)
+                                    Case 1036
+                                        oek(Linea)
+                                    Case 1037
+                                        oel(Linea)
+                                    Case 1038
+                                        oem(Linea)
+                                    Case 1039
+                                        oen()
+                                    Case 1040
+                                        oeo()
+                                    Case 1041
+                                        oep()
+                                    Case 1042
+                                        ofs()
+                                    Case 1043
+                                        ofu()
+                                    Case 1044
+                                        oer(ValorIN)
+                                    Case 1110
+                                        oeq()
+                                    Case 1045
+                                        oes()
+                                    Case 1047
+                                        oet()
+                                    Case 1048
+                                        oev()
+                                    Case 1049
+                                        oex()
+                                    Case 1050
+                                        oey()
+                                    Case 1051
+                                        oez()
+                                    Case 1052
+                                        ofa(ValorIN)
+                                    Case 1053
+                                        ofb()
+                                    Case 1054
+                                        ofc()
+                                    Case 1055
+                                        ofe()
+                                    Case 1061
+                                        off(ValorIN)
+                                    Case 1056
+                                        ofx(ValorIN, Linea)
+                                    Case 1062
+                                        ofg()
+                                    Case 1063
+                                        ofh()
+                                    Case 1064
+                                        ofi()
+                                    Case 1065
+                                        ofk()
+                                    Case 1066
+                                        ofj()
+                                    Case 1067
+                                        ofm()
+                                    Case 1068
+                                        ofn()
+                                    Case 1069
+                                        ofo()
+                                    Case 1071
+                                        ofp()
+                                    Case 1072
+                                        ofq()
+                                    Case 1073
+                                        ofr()
+                                    Case 1074
+                                        ofz(ValorOriginal, False)
+                                    Case 2001
+                                        ofz(ValorOriginal, True)
+                                    Case 1046
+                                        ogb(ValorIN)
+                                    Case 1093
+                                        ogc()
+                                    Case 1092
+                                        oge()
+                                    Case 1075
+                                        ogf()
+                                    Case 1076
+                                        oga(ValorIN)
+                                    Case 1077
+                                        ogg(ValorIN)
+                                    Case 1078
+                                        ogh(ValorIN)
+                                    Case 1079
+                                        ogi()
+                                    Case 1080
+                                        ogj(Linea)
+                                    Case 1081
+                                        ogk()
+                                    Case 1082
+                                        ogl()
+                                    Case 1083
+                                        ogm()
+                                    Case 1084
+                                        ogn()
+                                    Case 1085
+                                        ogs()
+                                    Case 1086
+                                        ogt()
+                                    Case 1087
+                                        ogu()
+                                    Case 1088
+                                        ogv()
+                                    Case 1089
+                                        ogw()
+                                    Case 1090
+                                        ogx()
+                                    Case 1091
+                                        ofl()
+                                    Case 1094
+                                        ofv()
+                                    Case 1095
+                                        ofw()
+                                    Case 1096
+                                        oda()
+                                    Case 1097
+                                        ogy(Linea)
+                                    Case 1098
+                                        ogr()
+                                    Case 1099
+                                        ogo()
+                                    Case 1100
+                                        ogz()
+                                    Case 1101
+                                        ofd()
+                                    Case 1103
+                                        ocz()
+                                    Case 1102
+                                        PrinterHolder._printer.__n3cbc013618f307c08d2cbbb3(Nothing, CashDesk, False, False)
+                                    Case 1104
+                                        oha()
+                                    Case 1105
+                                        ohb(ValorIN)
+                                    Case 1106
+                                        ohc()
+                                    Case 1107
+                                        ohd(ValorIN, "", 0)
+                                    Case 1108
+                                        ohe(ComandasSel)
+                                    Case 1109
+                                        ogd()
+                                    Case 1111
+                                        ogp()
+                                    Case 1112
+                                        ogq()
+                                    Case 1113
+                                        okq()
+                                    Case 1117
+                                        okr()
+                                    Case 1114
+                                        odf()
+                                    Case 1116
+                                        ohg()
+                                    Case 1118
+                                        oeu()
+                                    Case 1119
+                                        oej(Linea)
+                                    Case 1120
+                                        ohh()
+                                    Case 1121
+                                        ohi(ValorIN)
+                                    Case 1122
+                                        ohj(ValorIN)
+                                    Case 1123
+                                        nlr()
+                                    Case 1124
+                                        oew()
+                                    Case 1999
+                                        pit(UtilidadEspecial, ValorIN, Linea)
+                                    Case 598
+                                        ofy()
+                                    Case 599
+                                        ohk()
+                                End Select
+                                IsProcessing = False
+                            End If
+                        End If
+                    End If
+                End If
+            End If
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Cancels the given lines, or the line from CurrentOrder.mlq when none are given. Each line is
+    ''' either cancelled through ocu with one shared reason, or reported with the reason it was
+    ''' kept. If okj returns False at any prompt, nothing is cancelled.
+    ''' </summary>
+    Private Sub CancelLines(ByVal Lineas() As DsComandas.Comandas_LineasRow)
+
+        Dim DivisionConfirmada, SeparacionConfirmada As Boolean
+
+        If Lineas Is Nothing Then
+            ' A one-element array lets both paths share the code below.
+            Lineas = New DsComandas.Comandas_LineasRow(0) {}
+            Lineas(0) = CurrentOrder.mlq(_submesaNumber)
+        End If
+
+        ' A Nothing first entry, for example when mlq returns Nothing, ends the call with no
+        ' message.
+        If Lineas(0) IsNot Nothing Then
+            Dim UnaLinea As Boolean = Lineas.Length = 1
+            ' Several lines whose count equals CurrentOrder.mpn(_submesaNumber) go to ocv, the
+            ' same routine as function 1009. Every per-line check below is then skipped. A single
+            ' line never takes this path.
+            If Not UnaLinea AndAlso Lineas.Length = CurrentOrder.mpn(_submesaNumber) Then
+                ocv()
+                Return
+            End If
+            ' When ComandaFacturada_Weblink is set, no line can be cancelled.
+            If CurrentOrder.mhb.ComandaFacturada_Weblink Then
+                MessageBoxError(Traducs.Traducs.Traduc(23155), False, False)
+                Return
+            End If
+
+            Dim Anulables(), NoAnulables() As DsComandas.Comandas_LineasRow
+            Dim Motivos() As String
+            Dim Motivo As String
+            Dim PuedeEmitido, PuedeAparcada, PuedeCocina As Boolean
+            Dim MotivoAnulacion, MotivoEmitido, MotivoCocina As String
+            Dim Copia As Order2
+            Dim Mensaje As String
+
+            ' This works on a full copy, so CurrentOrder stays unchanged if the request is
+            ' refused. Lines are matched by Linea number in Copia.Lin(1), using a filter such as
+            ' "Linea = 5". After moi() recomputes the copy, a bcfb above Total_Con_Propina refuses
+            ' the whole request.
+            If CurrentOrder.bceu Then
+                Copia = New Order2(True, True, True, True, True, True, True, True, True)
+                CapaUtil.zDatos.CopiaMto(Copia, CurrentOrder)
+                For Each dr As DsComandas.Comandas_LineasRow In Lineas
+                    For Each Fila As DsComandas.Comandas_LineasRow In Copia.Lin(1).Select(String.Format("Linea = {0}", dr.Linea))
+                        Fila.Delete()
+                    Next
+                Next
+                Copia.moi()
+                If Copia.bcfb > Copia.mhb.Total_Con_Propina Then
+                    Mensaje = Traducs.Traducs.Traduc(22457)
+                    ' Text 22458 is used for one line. 22459 is appended in both cases.
+                    If UnaLinea Then
+                        Mensaje = Traducs.Traducs.Traduc(22458)
+                    End If
+                    Mensaje = Mensaje & vbCrLf & Traducs.Traducs.Traduc(22459)
+                    MessageBoxError(Mensaje, False, False)
+                    Return
+                End If
+            End If
+
+            Anulables = Nothing
+            NoAnulables = Nothing
+            Motivos = Nothing
+            Motivo = ""
+            ' These are read once for the whole batch. By the checks below, pps(2) gates lines
+            ' with kitchen-printed units, pps(0) gates lines with Comprobante_Emitido, and pps(1)
+            ' gates parked lines.
+            PuedeEmitido = HandyManager.pps(0)
+            PuedeAparcada = HandyManager.pps(1)
+            PuedeCocina = HandyManager.pps(2)
+
+            ' Every refusal must add to Motivos and to NoAnulables together, because the report
+            ' reads Motivos(i) as the reason for NoAnulables(i). The first check that fails
+            ' decides a line's reason, and only one reason is kept per line.
+            For Each Lin As DsComandas.Comandas_LineasRow In Lineas
+                If Not PuedeCocina AndAlso Lin.Uds_Impre_Cocina > 0D Then
+                    Motivo = Traducs.Traducs.Traduc(9276)
+                    CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                    Order2.muk(NoAnulables, Lin)
+                ElseIf Not PuedeEmitido And Lin.Comprobante_Emitido Then
+                    Motivo = Traducs.Traducs.Traduc(9267)
+                    CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                    Order2.muk(NoAnulables, Lin)
+                ElseIf Not PuedeAparcada And Lin.Linea_Aparcada Then
+                    Motivo = Traducs.Traducs.Traduc(14818)
+                    CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                    Order2.muk(NoAnulables, Lin)
+                Else
+                    ' The question is asked only when mki(Lin) holds. A Yes covers later
+                    ' VieneDeLaDivision lines in this call. A No refuses only this line, so the
+                    ' next such line asks again.
+                    If Lin.VieneDeLaDivision AndAlso Not DivisionConfirmada AndAlso CurrentOrder.mki(Lin) Then
+                        If MessageBoxPregunta(Traducs.Traducs.Traduc(20455) & vbCrLf & Traducs.Traducs.Traduc(4171), MessageBoxButtons.YesNo, DialogResult.Yes) = DialogResult.Yes Then
+                            DivisionConfirmada = True
+                        Else
+                            Motivo = Traducs.Traducs.Traduc(9269)
+                            CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                            Order2.muk(NoAnulables, Lin)
+                            Continue For
+                        End If
+                    End If
+                    ' Same rule for VieneDeLaSeparacion lines, with its own flag.
+                    If Lin.VieneDeLaSeparacion AndAlso Not SeparacionConfirmada AndAlso CurrentOrder.mki(Lin) Then
+                        If MessageBoxPregunta(Traducs.Traducs.Traduc(20456) & vbCrLf & Traducs.Traducs.Traduc(4171), MessageBoxButtons.YesNo, DialogResult.Yes) = DialogResult.Yes Then
+                            SeparacionConfirmada = True
+                        Else
+                            Motivo = Traducs.Traducs.Traduc(9270)
+                            CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                            Order2.muk(NoAnulables, Lin)
+                            Continue For
+                        End If
+                    End If
+                    If Lin.Tipo_Bono = 1D AndAlso CurrentOrder.mng(Lin) Then
+                        Motivo = Traducs.Traducs.Traduc(9271)
+                        CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                        Order2.muk(NoAnulables, Lin)
+                    ElseIf RechargeClient.ahsi(Lin.Tipo_Recarga) Then
+                        oqh(Lin)
+                        CapaUtil.zRutinas.AnyadirAlArray(Motivos, "")
+                        Order2.muk(NoAnulables, Lin)
+                    ElseIf RechargeClient.ahsj(Lin.Tipo_Recarga) Then
+                        Motivo = Traducs.Traducs.Traduc(9272)
+                        CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                        Order2.muk(NoAnulables, Lin)
+                    Else
+                        ' With pva 6, only lines whose Linea_Oferta matches pvg.LineaOferta can be
+                        ' cancelled. For those, the sold count drops here and the handler gets the
+                        ' units left. For example, with 20 offered and 12 sold, a 3-unit line
+                        ' leaves 9 sold and 11 reported.
+                        If OfferManager.pva = 6 Then
+                            If Lin.Linea_Oferta = OfferManager.pvg.LineaOferta Then
+                                OfferManager.pvg.UnidadesVendidas -= Lin.Unidades
+                                _stockUpdateHandler?.Invoke(OfferManager.pvg.DepartamentoCod, OfferManager.pvg.DepartamentoDesc, OfferManager.pvg.UnidadesOferta - OfferManager.pvg.UnidadesVendidas)
+                            Else
+                                Motivo = Traducs.Traducs.Traduc(9273)
+                                CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                                Order2.muk(NoAnulables, Lin)
+                                Continue For
+                            End If
+                        End If
+                        ' A Regalo line with a LoyaltyId is kept even after passing every earlier
+                        ' check.
+                        If Lin.Regalo AndAlso Lin.LoyaltyId.Length > 0 Then
+                            Motivo = "NO ES POSIBLE ANULAR ESTA LÍNEA PORQUE PERTENECE A UNA RECOMPENSA DE FIDELIZACIÓN."
+                            CapaUtil.zRutinas.AnyadirAlArray(Motivos, Motivo)
+                            Order2.muk(NoAnulables, Lin)
+                        Else
+                            Order2.muk(Anulables, Lin)
+                        End If
+                    End If
+                End If
+            Next
+
+            MotivoAnulacion = ""
+            MotivoEmitido = ""
+            MotivoCocina = ""
+
+            ' When nothing is cancellable, no prompt is shown and the code goes straight to the
+            ' report. Otherwise, if okj(2) returns False, the call ends with nothing cancelled and
+            ' no refusal reported.
+            If Anulables Is Nothing OrElse okj(2, MotivoAnulacion) Then
+                ' Only when MotivoAnulacion is still empty, the selected lines are searched for
+                ' one with Comprobante_Emitido or kitchen-printed units. Refused lines are
+                ' included in this search.
+                If MotivoAnulacion = "" Then
+                    For Each LinMotivo As DsComandas.Comandas_LineasRow In Lineas
+                        If LinMotivo.Comprobante_Emitido OrElse LinMotivo.Uds_Impre_Cocina > 0D Then
+                            ' A line with Comprobante_Emitido asks okj(4) first, and an empty
+                            ' answer falls back to okj(5). A kitchen-only line goes straight to
+                            ' okj(5). A False from either ends the call with nothing cancelled.
+                            If LinMotivo.Comprobante_Emitido AndAlso Not okj(4, MotivoEmitido) Then
+                                Return
+                            End If
+                            MotivoAnulacion = MotivoEmitido
+                            If MotivoEmitido = "" Then
+                                If Not okj(5, MotivoCocina) Then
+                                    Return
+                                End If
+                                MotivoAnulacion = MotivoCocina
+                            End If
+                            ' The first non-empty reason stops the search and is applied to every
+                            ' cancelled line.
+                            If MotivoAnulacion <> "" Then
+                                Exit For
+                            End If
+                        End If
+                    Next
+                End If
+
+                If Anulables IsNot Nothing Then
+                    For Each LinAnular As DsComandas.Comandas_LineasRow In Anulables
+                        ocu(MotivoAnulacion, LinAnular)
+                    Next
+                End If
+
+                If NoAnulables IsNot Nothing Then
+                    ' With one line, Motivo still holds that line's reason. It is empty after the
+                    ' recharge branch, so no box is shown then.
+                    If UnaLinea Then
+                        If Not String.IsNullOrEmpty(Motivo) Then
+                            MessageBoxError(Motivo, False, False)
+                        End If
+                    ElseIf NoAnulables.Length = 1 Then
+                        ' Motivos(0) is the reason for the only refused line.
+                        MessageBoxError(String.Format(Traducs.Traducs.Traduc(17426), NoAnulables(0).Descripcion, Motivos(0)), False, False)
+                    Else
+                        Motivo = Traducs.Traducs.Traduc(17427)
+                        Dim LinNoAnulada As DsComandas.Comandas_LineasRow
+                        For Indice As Integer = 0 To NoAnulables.Length - 1
+                            LinNoAnulada = NoAnulables(Indice)
+                            Motivo = Motivo & vbCrLf & String.Format("{0}: {1}", LinNoAnulada.Descripcion, Motivos(Indice))
+                        Next
+                        MessageBoxError(Motivo, False, False)
+                    End If
+                End If
+
+                ' This follow-up runs only when at least one line was cancelled. mof() runs only
+                ' while IsPrinting is False. LicenseKey gets ajdh with the order while printing,
+                ' and ajdj otherwise.
+                If Anulables IsNot Nothing Then
+                    If Not IsPrinting Then
+                        CurrentOrder.mof()
+                    End If
+                    If LicenseKey IsNot Nothing Then
+                        If IsPrinting Then
+                            LicenseKey.ajdh(CurrentOrder)
+                        Else
+                            LicenseKey.ajdj()
+                        End If
+                    End If
+                    If UnaLinea Then
+                        _completedHandler?.Invoke()
+                    Else
+                        ' NoAnulables is Nothing here when every selected line was cancelled.
+                        _linesHandler?.Invoke(NoAnulables)
+                    End If
+                End If
+            End If
+        End If
+
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,27 @@
+Imports CapaUtil
+Imports System.IO
+Imports System.IO.Compression
+Imports CapaDatos_Comunicaciones
+
+Partial Public Class PacketFileExporter
+    Implements System.IDisposable
+
+    Private DirectorioDestino As String
+    Private FactoriaPipe As IPipeFactory
+    Private ListaPasosLogCopiasErroneas As List(Of ChargeDetails)
+    Private DirectorioTrabajo As DirectoryInfo
+    Private Credenciales As Credentials
+    Private LogProceso As ILog
+    Private EstoyDeshaciendo As Boolean
+
+    ''' <summary>
+    ''' Write-only, so callers can hand in the log kept in LogProceso but cannot read it back
+    ''' through here.
+    ''' </summary>
+    Public WriteOnly Property Log As ILog
+        Set(value As ILog)
+            Me.LogProceso = value
+        End Set
+    End Property
+
+End Class

@@ -1,0 +1,5 @@
+Public Class PaymentMessage
+
+    Public Property Message As String
+
+End Class

@@ -1,0 +1,432 @@
+Imports CapaDatos
+Imports CapaDatos_Stocks
+Imports CapaUtil
+Imports System.Windows.Forms
+Imports Traducs.Traducs
+Imports vb = Microsoft.VisualBasic
+
+Partial Public Class PriceUpdater2
+    Inherits zMantenimiento
+    Implements IPrintableDesign
+
+    ''' <summary>
+    ''' Recalculates the five sale prices of each line's article from the line cost, when the
+    ''' article allows it, and saves the article. If pGrabarLinea_PVP_AlbP is set, it passes records
+    ''' of the changes to ProcesarPreciosModificados. Lines whose article cannot be read are
+    ''' skipped.
+    ''' </summary>
+    Public Sub UpdateArticlePrices(ByVal pGrabarLinea_PVP_AlbP As Boolean,
+                   Optional ByVal EsMostrador As Boolean = False,
+                   Optional ByVal ValidarPrecioMin As Boolean = False,
+                   Optional ByVal NuevoPrecio As Boolean = False)
+
+        Dim row As DsAlbaranesC.AlbaranesC_LineasRow
+
+        Dim Codigo As Decimal
+
+        Dim bMB As New ArticuloMantenimiento(False, False, True, False, False, False, False, False, False, False, False)
+
+        Dim Tasa_Tipo_Iva_Venta As Decimal = 0
+        Dim Tasa_Recargo_Venta As Decimal = 0
+
+        ' Only indexes 1 to 5 are used, matching PVP1 to PVP5; index 0 stays unused.
+        Dim PVPAlbPVieja(5) As Decimal
+
+        Dim blLinError() As PriceRecord   'Precios nuevos grabados
+        Dim blLinPVP() As PriceErrorRecord   'Precios anteriores y coste de la línea
+        Dim bLinSegViaje() As PriceRecord   'Precios calculados
+
+        Dim Idx As Integer = 0
+
+        ' The arrays get one slot per line, so they never overflow, but only saved lines fill a
+        ' slot. Trailing slots stay Nothing.
+        ReDim blLinError(Lin(1).Select.GetUpperBound(0))
+        ReDim blLinPVP(Lin(1).Select.GetUpperBound(0))
+        ReDim bLinSegViaje(Lin(1).Select.GetUpperBound(0))
+
+        ' Read once for the whole note. When set, the article is saved even if no level changed,
+        ' and free articles whose cost matches get their old prices back.
+        Dim Cambiar_PVP_Entrar_AlbaP As Boolean = AppConfig.PriceSettings.CambiarPVPEntrarAlbaP
+
+        Dim Incr1Precio As Decimal
+        Dim Incr2Precio As Decimal
+        Dim Incr3Precio As Decimal
+        Dim Incr4Precio As Decimal
+        Dim Incr5Precio As Decimal
+
+        Dim Tipo_Redondeo As Integer
+        Dim Multiplo_Redondeo As Decimal
+        Dim No_Dto_Compra_Calculo_Coste As Boolean
+        Dim PVP_Linea_Resultado_Mayor As Boolean
+        Dim Sumar_Restar_AlFinal As Decimal
+
+        Dim PrecioProm As Decimal
+        Dim DtoProm As Decimal
+
+        Dim con_Uds_X_Coef As Decimal
+
+        Dim Coeficiente As Decimal
+        Dim PrecioUnitario As Decimal
+
+        Dim Signo As Decimal
+
+        Dim PrecioSinIVAAlb2 As Decimal
+        Dim PrecioSinIVAAlb3 As Decimal
+        Dim PrecioSinIVAAlb4 As Decimal
+        Dim PrecioSinIVAAlb5 As Decimal
+
+        Dim PrecioSinIVAAlbR1 As Decimal
+        Dim PrecioSinIVAAlbR2 As Decimal
+        Dim PrecioSinIVAAlbR3 As Decimal
+        Dim PrecioSinIVAAlbR4 As Decimal
+        Dim PrecioSinIVAAlbR5 As Decimal
+
+        Dim PrecioSinIVAAlb As Decimal
+
+        Dim Articulo_Actualizar_AlbP As Boolean
+        Dim Articulo_Actualizar_AlbP2 As Boolean
+        Dim Articulo_Actualizar_AlbP3 As Boolean
+        Dim Articulo_Actualizar_AlbP4 As Boolean
+        Dim Articulo_Actualizar_AlbP5 As Boolean
+
+        For Each row In Lin(1).Select
+
+            Codigo = row.Cod_Articulo
+
+            If bMB.Leer(Codigo) Then
+
+                With bMB.FilaArticulo
+
+                    If .Cambiar_PVP_Entrar_AlbaC Then
+
+                        ' Incremento de IVA en la Compra:
+                        '
+                        '   Cuando el incremento está activo recuperamos la tasa
+                        '   del IVA de venta del artículo, que se suma a los
+                        '   incrementos de precio.
+
+                        If .Anyadir_Incremento_IVA Then
+
+                            TaxCalculator.TasaTipoIva(.Codigo_IVA_Venta, Tasa_Tipo_Iva_Venta, Tasa_Recargo_Venta)
+
+                        End If
+
+                        ' Guardamos para ver si hay cambio.
+                        PVPAlbPVieja(1) = .PVP1
+                        PVPAlbPVieja(2) = .PVP2
+                        PVPAlbPVieja(3) = .PVP3
+                        PVPAlbPVieja(4) = .PVP4
+                        PVPAlbPVieja(5) = .PVP5
+
+                        Incr1Precio = .Por_Increm_Precio_1
+                        Incr2Precio = .Por_Increm_Precio_2
+                        Incr3Precio = .Por_Increm_Precio_3
+                        Incr4Precio = .Por_Increm_Precio_4
+                        Incr5Precio = .Por_Increm_Precio_5
+
+                        Tipo_Redondeo = CInt(.Tipo_Redondeo)
+                        Multiplo_Redondeo = .Multiplo_Redondeo
+
+                        No_Dto_Compra_Calculo_Coste = .No_Dto_Compra_Calculo_Coste
+                        PVP_Linea_Resultado_Mayor = .Cambiar_Precio_Si_Result_Mayor_Actual
+
+                        Sumar_Restar_AlFinal = .Sumar_Restar_AlFinal
+
+                        PrecioProm = row.Precio
+                        DtoProm = row.Dto
+
+                        Coeficiente = row.Coeficiente
+
+                        ' A zero coefficient counts as one, so the divisions below never divide by
+                        ' zero.
+                        If Coeficiente = 0 Then Coeficiente = 1
+
+                        ' With No_Dto_Compra_Calculo_Coste the unit cost ignores line discounts.
+                        ' Otherwise it comes from the line total, which includes them: a total of
+                        ' 90 over 10 units with coefficient 1 gives 9.00. With zero units the list
+                        ' price is used instead.
+                        If No_Dto_Compra_Calculo_Coste Then
+                            PrecioUnitario = row.Precio / Coeficiente
+                        Else
+                            con_Uds_X_Coef = row.Uds * Coeficiente
+                            If con_Uds_X_Coef <> 0 Then
+                                PrecioUnitario = row.Total / con_Uds_X_Coef
+                            Else
+                                PrecioUnitario = row.Precio / Coeficiente
+                            End If
+                        End If
+
+                        ' Markup and rounding work on the magnitude, so negative lines round the
+                        ' same way as positive ones. The sign is put back after the update
+                        ' decision. A zero cost gives sign 0 and so zero prices.
+                        Signo = Math.Sign(PrecioUnitario)
+                        PrecioUnitario = Math.Abs(PrecioUnitario)
+
+                        ' Markups are percentages on the unit cost: 9.00 with 25 gives 11.25.
+                        PrecioSinIVAAlbR1 = (1 + Incr1Precio / 100) * PrecioUnitario
+                        PrecioSinIVAAlbR2 = (1 + Incr2Precio / 100) * PrecioUnitario
+                        PrecioSinIVAAlbR3 = (1 + Incr3Precio / 100) * PrecioUnitario
+                        PrecioSinIVAAlbR4 = (1 + Incr4Precio / 100) * PrecioUnitario
+                        PrecioSinIVAAlbR5 = (1 + Incr5Precio / 100) * PrecioUnitario
+
+                        ' Tax is applied on top of the markup, so with 21 the 11.25 above becomes
+                        ' 13.6125.
+                        If .Anyadir_Incremento_IVA Then
+
+                            ' Sumamos el incremento del IVA a cada uno de los precios.
+
+                            PrecioSinIVAAlbR1 *= (1 + Tasa_Tipo_Iva_Venta / 100)
+                            PrecioSinIVAAlbR2 *= (1 + Tasa_Tipo_Iva_Venta / 100)
+                            PrecioSinIVAAlbR3 *= (1 + Tasa_Tipo_Iva_Venta / 100)
+                            PrecioSinIVAAlbR4 *= (1 + Tasa_Tipo_Iva_Venta / 100)
+                            PrecioSinIVAAlbR5 *= (1 + Tasa_Tipo_Iva_Venta / 100)
+
+                        End If
+
+                        ' Tipo_Redondeo 2 rounds up to the next multiple, 3 rounds down, and 1 or
+                        ' any other value leaves the price as is. A zero multiple skips rounding.
+                        ' With multiple 0.05, 13.6125 becomes 13.65 in mode 2 and 13.60 in mode 3.
+                        ' Mode 2 uses the PrecioSinIVAAlb variables as scratch; they are
+                        ' overwritten below.
+                        Select Case Tipo_Redondeo
+
+                            Case 2
+                                If Multiplo_Redondeo <> 0 Then
+                                    PrecioSinIVAAlb = Int(PrecioSinIVAAlbR1 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    PrecioSinIVAAlb2 = Int(PrecioSinIVAAlbR2 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    PrecioSinIVAAlb3 = Int(PrecioSinIVAAlbR3 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    PrecioSinIVAAlb4 = Int(PrecioSinIVAAlbR4 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    PrecioSinIVAAlb5 = Int(PrecioSinIVAAlbR5 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    If PrecioSinIVAAlb <> PrecioSinIVAAlbR1 Then
+                                        PrecioSinIVAAlbR1 = PrecioSinIVAAlb + Multiplo_Redondeo
+                                    End If
+
+                                    If PrecioSinIVAAlb2 <> PrecioSinIVAAlbR2 Then
+                                        PrecioSinIVAAlbR2 = PrecioSinIVAAlb2 + Multiplo_Redondeo
+                                    End If
+
+                                    If PrecioSinIVAAlb3 <> PrecioSinIVAAlbR3 Then
+                                        PrecioSinIVAAlbR3 = PrecioSinIVAAlb3 + Multiplo_Redondeo
+                                    End If
+
+                                    If PrecioSinIVAAlb4 <> PrecioSinIVAAlbR4 Then
+                                        PrecioSinIVAAlbR4 = PrecioSinIVAAlb4 + Multiplo_Redondeo
+                                    End If
+
+                                    If PrecioSinIVAAlb5 <> PrecioSinIVAAlbR5 Then
+                                        PrecioSinIVAAlbR5 = PrecioSinIVAAlb5 + Multiplo_Redondeo
+                                    End If
+                                End If
+
+                            Case 3
+                                If Multiplo_Redondeo <> 0 Then
+                                    PrecioSinIVAAlbR1 = Int(PrecioSinIVAAlbR1 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    PrecioSinIVAAlbR2 = Int(PrecioSinIVAAlbR2 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    PrecioSinIVAAlbR3 = Int(PrecioSinIVAAlbR3 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    PrecioSinIVAAlbR4 = Int(PrecioSinIVAAlbR4 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                    PrecioSinIVAAlbR5 = Int(PrecioSinIVAAlbR5 / Multiplo_Redondeo) * Multiplo_Redondeo
+                                End If
+
+                            Case 1
+
+                        End Select
+
+                        ' The fixed amount is added after rounding, so 13.65 with -0.01 gives
+                        ' 13.64. It is skipped for any level where it would make the price
+                        ' negative.
+                        If PrecioSinIVAAlbR1 + Sumar_Restar_AlFinal >= 0 Then PrecioSinIVAAlbR1 += Sumar_Restar_AlFinal
+                        If PrecioSinIVAAlbR2 + Sumar_Restar_AlFinal >= 0 Then PrecioSinIVAAlbR2 += Sumar_Restar_AlFinal
+                        If PrecioSinIVAAlbR3 + Sumar_Restar_AlFinal >= 0 Then PrecioSinIVAAlbR3 += Sumar_Restar_AlFinal
+                        If PrecioSinIVAAlbR4 + Sumar_Restar_AlFinal >= 0 Then PrecioSinIVAAlbR4 += Sumar_Restar_AlFinal
+                        If PrecioSinIVAAlbR5 + Sumar_Restar_AlFinal >= 0 Then PrecioSinIVAAlbR5 += Sumar_Restar_AlFinal
+
+                        Articulo_Actualizar_AlbP = False
+                        Articulo_Actualizar_AlbP2 = False
+                        Articulo_Actualizar_AlbP3 = False
+                        Articulo_Actualizar_AlbP4 = False
+                        Articulo_Actualizar_AlbP5 = False
+
+                        ' With Cambiar_Precio_Si_Result_Mayor_Actual set, a level only changes
+                        ' when the new price is higher than the current one. The comparison uses
+                        ' the unsigned value, before the sign is restored.
+                        If (Not PVP_Linea_Resultado_Mayor) Or
+                            (PVP_Linea_Resultado_Mayor And
+                             PrecioSinIVAAlbR1 > .PVP1) Then Articulo_Actualizar_AlbP = True
+                        If (Not PVP_Linea_Resultado_Mayor) Or
+                            (PVP_Linea_Resultado_Mayor And
+                             PrecioSinIVAAlbR2 > .PVP2) Then Articulo_Actualizar_AlbP2 = True
+                        If (Not PVP_Linea_Resultado_Mayor) Or
+                            (PVP_Linea_Resultado_Mayor And
+                             PrecioSinIVAAlbR3 > .PVP3) Then Articulo_Actualizar_AlbP3 = True
+                        If (Not PVP_Linea_Resultado_Mayor) Or
+                            (PVP_Linea_Resultado_Mayor And
+                             PrecioSinIVAAlbR4 > .PVP4) Then Articulo_Actualizar_AlbP4 = True
+                        If (Not PVP_Linea_Resultado_Mayor) Or
+                            (PVP_Linea_Resultado_Mayor And
+                             PrecioSinIVAAlbR5 > .PVP5) Then Articulo_Actualizar_AlbP5 = True
+
+                        PrecioSinIVAAlb = PrecioSinIVAAlbR1 * Signo
+                        PrecioSinIVAAlb2 = PrecioSinIVAAlbR2 * Signo
+                        PrecioSinIVAAlb3 = PrecioSinIVAAlbR3 * Signo
+                        PrecioSinIVAAlb4 = PrecioSinIVAAlbR4 * Signo
+                        PrecioSinIVAAlb5 = PrecioSinIVAAlbR5 * Signo
+
+                        ' At the counter only PVP1 is considered. It changes whenever the signed
+                        ' result differs, regardless of the higher-price rule above.
+                        If EsMostrador Then
+                            Articulo_Actualizar_AlbP2 = False
+                            Articulo_Actualizar_AlbP3 = False
+                            Articulo_Actualizar_AlbP4 = False
+                            Articulo_Actualizar_AlbP5 = False
+
+                            If PrecioSinIVAAlb <> .PVP1 Then
+                                Articulo_Actualizar_AlbP = True
+                            Else
+                                Articulo_Actualizar_AlbP = False
+                            End If
+
+                            ' The question is asked only when PVP1 would change and
+                            ' ValidarPrecioMin is set. No is the default button, and any answer
+                            ' other than Yes keeps the current PVP1.
+                            If Articulo_Actualizar_AlbP And ValidarPrecioMin AndAlso zInterCU.MessageBoxBDP(String.Format(Traduc(5716), .PVP1, PrecioSinIVAAlbR1), "CONFIRMACIÓN", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, MessageBoxStyles.EstiloBasico.Normal, 0, False) <> DialogResult.Yes Then
+                                Articulo_Actualizar_AlbP = False
+
+                            End If
+                        End If
+
+                        If Articulo_Actualizar_AlbP Then .PVP1 = PrecioSinIVAAlb
+                        If Articulo_Actualizar_AlbP2 Then .PVP2 = PrecioSinIVAAlb2
+                        If Articulo_Actualizar_AlbP3 Then .PVP3 = PrecioSinIVAAlb3
+                        If Articulo_Actualizar_AlbP4 Then .PVP4 = PrecioSinIVAAlb4
+                        If Articulo_Actualizar_AlbP5 Then .PVP5 = PrecioSinIVAAlb5
+
+                        If Articulo_Actualizar_AlbP Or
+                               Articulo_Actualizar_AlbP2 Or
+                               Articulo_Actualizar_AlbP3 Or
+                               Articulo_Actualizar_AlbP4 Or
+                               Articulo_Actualizar_AlbP5 OrElse
+                               Cambiar_PVP_Entrar_AlbaP Then
+
+                            If NuevoPrecio Then bMB.FijarModo(1)
+
+                            Dim LibreTemp As Decimal
+                            Dim LTemp As Decimal
+
+                            ' Reference cost is UPC less the UDto percent from the first
+                            ' coefficient row, and stays 0 when there is none. It is compared with
+                            ' the line price less its discount: UPC 10 with UDto 10 matches a line
+                            ' of 10 with discount 10, both 9.00.
+                            LibreTemp = 0
+                            If bMB.Lin(3).Rows.Count > 0 Then
+                                LibreTemp = CType(bMB.Lin(3).Rows(0), CapaDatos.DsArticulos.Articulos_CoeficientesRow).UPC
+                                LTemp = CType(bMB.Lin(3).Rows(0), CapaDatos.DsArticulos.Articulos_CoeficientesRow).UDto
+                                LibreTemp *= (1 - LTemp / 100)
+                            End If
+
+                            Dim PrecioTemp As Decimal
+                            PrecioTemp = PrecioProm * (1 - DtoProm / 100)
+
+                            'en el caso de control de precios, libre=no habrá mensaje y simplemente cambiará el artículo libre1
+                            If (.Control_Precios_Albaranes AndAlso Not .Libre1) OrElse (.Control_Precios_Albaranes AndAlso .Libre1 AndAlso LibreTemp <> PrecioTemp) Then
+
+                                Dim Cambiar_PVP_Entrar_AlbaP_Divisa As Boolean = False
+                                Dim errAux(5) As Decimal
+
+                                'Guardo los precios calculados
+                                errAux(1) = PrecioSinIVAAlb
+                                errAux(2) = PrecioSinIVAAlb2
+                                errAux(3) = PrecioSinIVAAlb3
+                                errAux(4) = PrecioSinIVAAlb4
+                                errAux(5) = PrecioSinIVAAlb5
+
+                                ' The handler may change the elements of errAux, and those values
+                                ' then replace all five prices. If it leaves them, every level
+                                ' takes the calculated price, even levels the rules above left
+                                ' unchanged.
+                                RaiseEvent eErrorCosteSinPositivo(.Codigo, Traduc(5717), PVPAlbPVieja, errAux, PrecioProm, DtoProm, Cambiar_PVP_Entrar_AlbaP_Divisa)
+
+                                .PVP1 = errAux(1)
+                                .PVP2 = errAux(2)
+                                .PVP3 = errAux(3)
+                                .PVP4 = errAux(4)
+                                .PVP5 = errAux(5)
+
+                            End If
+
+                            ' Restoring after the event and before the save discards any price
+                            ' change for a free article whose cost matches.
+                            If Cambiar_PVP_Entrar_AlbaP And LibreTemp = PrecioTemp And .Libre1 Then
+
+                                .PVP1 = PVPAlbPVieja(1)
+                                .PVP2 = PVPAlbPVieja(2)
+                                .PVP3 = PVPAlbPVieja(3)
+                                .PVP4 = PVPAlbPVieja(4)
+                                .PVP5 = PVPAlbPVieja(5)
+
+                            End If
+
+                            ' The save comes after every price adjustment, so the stored values
+                            ' are the final ones.
+                            bMB.Grabar(False, True, True, True)
+
+                            If pGrabarLinea_PVP_AlbP Then
+
+                                ' Guardamos los precios con los que ha quedado el artículo.
+                                blLinError(Idx) = New PriceRecord
+                                ' These are the prices after the event and the restore, as saved.
+                                blLinError(Idx).wC_Articulo = .Codigo
+                                blLinError(Idx).wNuevoPVP_1 = .PVP1
+                                blLinError(Idx).wNuevoPVP_2 = .PVP2
+                                blLinError(Idx).wNuevoPVP_3 = .PVP3
+                                blLinError(Idx).wNuevoPVP_4 = .PVP4
+                                blLinError(Idx).wNuevoPVP_5 = .PVP5
+
+                                ' Keep this condition identical to the event condition above, so
+                                ' the old-price and calculated-price records match the lines that
+                                ' raised it. Other lines leave those slots Nothing.
+                                If (.Control_Precios_Albaranes AndAlso Not .Libre1) OrElse (.Control_Precios_Albaranes AndAlso .Libre1 AndAlso LibreTemp <> PrecioTemp) Then
+
+                                    ' Guardamos los precios anteriores y el coste de la línea.
+                                    blLinPVP(Idx) = New PriceErrorRecord
+                                    blLinPVP(Idx).wC_Articulo = .Codigo
+                                    blLinPVP(Idx).wPVP_1 = PVPAlbPVieja(1)
+                                    blLinPVP(Idx).wPVP_2 = PVPAlbPVieja(2)
+                                    blLinPVP(Idx).wPVP_3 = PVPAlbPVieja(3)
+                                    blLinPVP(Idx).wPVP_4 = PVPAlbPVieja(4)
+                                    blLinPVP(Idx).wPVP_5 = PVPAlbPVieja(5)
+                                    blLinPVP(Idx).wPrecio_Coste_Albaran = PrecioProm
+                                    blLinPVP(Idx).wDto_Albaran = DtoProm
+
+                                    ' Y los precios calculados a partir del coste.
+                                    bLinSegViaje(Idx) = New PriceRecord
+                                    bLinSegViaje(Idx).wC_Articulo = .Codigo
+                                    bLinSegViaje(Idx).wNuevoPVP_1 = PrecioSinIVAAlb
+                                    bLinSegViaje(Idx).wNuevoPVP_2 = PrecioSinIVAAlb2
+                                    bLinSegViaje(Idx).wNuevoPVP_3 = PrecioSinIVAAlb3
+                                    bLinSegViaje(Idx).wNuevoPVP_4 = PrecioSinIVAAlb4
+                                    bLinSegViaje(Idx).wNuevoPVP_5 = PrecioSinIVAAlb5
+
+                                End If
+
+                                ' Idx only advances for saved lines, so one index points at the
+                                ' same article in all three arrays.
+                                Idx += 1
+
+                            End If
+
+                        End If
+                    End If
+                End With
+            End If
+        Next
+
+        If pGrabarLinea_PVP_AlbP Then
+
+            ' Called even when no line was saved; the arrays may then hold only Nothing.
+            ProcesarPreciosModificados(blLinError, blLinPVP, bLinSegViaje)
+
+        End If
+
+    End Sub
+
+End Class

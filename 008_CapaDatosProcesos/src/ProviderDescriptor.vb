@@ -1,0 +1,4 @@
+Partial Public Class ProviderDescriptor
+    Inherits LoyaltyProviderBase
+
+End Class

@@ -1,0 +1,10 @@
+Public Class ReceiptBuilder
+
+    ''' <summary>
+    ''' Same four collaborators as TicketPrintRequest, without its filter and sort strings.
+    ''' </summary>
+    Private _session As SessionContext
+    Private _priceRules As PriceRules
+    Private _sortBuilder As SortClauseBuilder
+    Private _orderMapper As ArticleOrderMapper
+End Class

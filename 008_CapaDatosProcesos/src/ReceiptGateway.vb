@@ -1,0 +1,26 @@
+Imports CapaDatos
+
+Partial Public Class ReceiptGateway : Implements IPaymentGateway
+
+    Private parentWindow As System.Windows.Forms.IWin32Window
+
+    '-- config de la pasarela asociada
+    Private gatewayConfig As CapaDatos.DsConfigPasarelaPago.Config_VisaPaylinkRow
+
+    '-- impresora a utilizar para el pago
+    Private printer As CapaDatos.DsImpresoras.ImpresorasRow
+
+    '-- interfaz pàra registrar los logs de la transacción.
+    Private log As CapaUtil.ILog
+
+    ''' <summary>
+    ''' Write-only: the window is kept in parentWindow and cannot be read back through this
+    ''' property.
+    ''' </summary>
+    Public WriteOnly Property OwnerWindow As System.Windows.Forms.IWin32Window
+        Set(ByVal value As System.Windows.Forms.IWin32Window)
+            parentWindow = value
+        End Set
+    End Property
+
+End Class

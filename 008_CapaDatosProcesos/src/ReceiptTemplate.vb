@@ -1,0 +1,7 @@
+Public Class ReceiptTemplate
+
+    ''' <summary>
+    ''' Its only state is the session, which is Nothing until assigned.
+    ''' </summary>
+    Private _session As SessionContext
+End Class

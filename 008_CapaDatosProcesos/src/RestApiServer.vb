@@ -1,0 +1,10 @@
+Imports Nancy.Security
+Imports Nancy
+
+Public Class RestApiServer
+  Inherits ServerHost
+  ''' <summary>
+  ''' Keeps its own context; the base class field stays private and separate.
+  ''' </summary>
+  Private _contexto As ContextHolder
+End Class

@@ -1,0 +1,114 @@
+Imports CapaUtil
+
+
+Partial Public Class ServerConfigValidator
+    Inherits zMantenimiento
+
+    Protected Overrides Sub ValidarCampoLineas(ByVal Tabla As Integer,
+                                               ByRef Columna As DataColumn,
+                                               ByRef Fila As DataRow,
+                                               ByRef Valor As Object,
+                                               ByRef MensajeError As String)
+
+        Dim Encontrado As Boolean
+
+        If Tabla = 1 Then
+            ' The address is trimmed. A blank value or one that EsFormatoIpLan rejects is silently
+            ' replaced with "Any" rather than reported.
+            If Columna.ColumnName = "ListeningIP" Then
+                Servidor.ListeningIP = Servidor.ListeningIP.Trim()
+                If Servidor.ListeningIP <> "Any" Then
+                    If Servidor.ListeningIP.Trim() = "" OrElse Not zClsAplicacion.ConexBdp.EsFormatoIpLan(Servidor.ListeningIP) Then
+                        Servidor.ListeningIP = "Any"
+                    End If
+                End If
+            End If
+
+            If Columna.ColumnName = "ListeningPort" Then
+                ' Only ports 1 to 65535 are accepted.
+                If Servidor.ListeningPort <= 0 OrElse Servidor.ListeningPort > 65535 Then
+                    MensajeError = Traducs.Traducs.Traduc(22404)
+                End If
+            End If
+
+            If PuedoValidar(Fila, Traducs.Traducs.Traduc(23215), New String() {"UsarPassword", "TipoServicio"}) Then
+                ' Service types 5, 8 and 10 must use a password.
+                If Servidor.TipoServicio = 5 OrElse Servidor.TipoServicio = 8 OrElse Servidor.TipoServicio = 10 Then
+                    If Not Servidor.UsarPassword Then
+                        ActivaError("")
+                    End If
+                End If
+            End If
+
+            If PuedoValidar(Fila, Traducs.Traducs.Traduc(21452), New String() {"ClaveEncriptacion", "UsarPassword", "TipoServicio"}) Then
+                If Servidor.TipoServicio = 5 OrElse Servidor.TipoServicio = 8 OrElse Servidor.TipoServicio = 4 OrElse
+                    Servidor.TipoServicio = 6 OrElse Servidor.TipoServicio = 2 OrElse Servidor.TipoServicio = 10 Then
+                    ' With a password, the key needs at least 8 characters after trimming. Type 2
+                    ' without a password accepts an empty key, but a non-empty key still needs 8.
+                    If Servidor.UsarPassword Then
+                        If Servidor.ClaveEncriptacion.Trim().Length < 8 Then
+                            ActivaError("")
+                        End If
+                    ElseIf Servidor.TipoServicio = 2 AndAlso Servidor.ClaveEncriptacion.Trim().Length > 0 AndAlso Servidor.ClaveEncriptacion.Trim().Length < 8 Then
+                        ActivaError("")
+                    End If
+                End If
+            End If
+
+            If PuedoValidar(Fila, Traducs.Traducs.Traduc(21453), New String() {"Audiencia", "UsarPassword", "TipoServicio"}) Then
+                If Servidor.TipoServicio = 5 OrElse Servidor.TipoServicio = 8 OrElse Servidor.TipoServicio = 4 OrElse
+                    Servidor.TipoServicio = 6 OrElse Servidor.TipoServicio = 2 OrElse Servidor.TipoServicio = 10 Then
+                    ' The audience is required alongside a password. Type 2 without a password
+                    ' needs it only when a key is given.
+                    If Servidor.UsarPassword Then
+                        If Servidor.Audiencia.Trim().Length < 1 Then
+                            ActivaError("")
+                        End If
+                    ElseIf Servidor.TipoServicio = 2 AndAlso Servidor.ClaveEncriptacion.Trim().Length > 0 AndAlso Servidor.Audiencia.Trim().Length < 1 Then
+                        ActivaError("")
+                    End If
+                End If
+            End If
+        End If
+
+        If Tabla = 2 Then
+            If Columna.ColumnName = "Login" Then
+                Usuario.Login = Usuario.Login.Trim()
+                If Usuario.Login = "" Then
+                    MensajeError = Traducs.Traducs.Traduc(17379)
+                Else
+                    Dim ServidorUsuario As CapaDatos.DsConfigWebService.Config_WebService_ServidoresRow = ObtenerServidor(Usuario)
+                    ' Logins for a type 2 server must contain "@".
+                    If ServidorUsuario IsNot Nothing AndAlso ServidorUsuario.TipoServicio = 2 AndAlso Not Usuario.Login.Contains("@") Then
+                        MensajeError = Traducs.Traducs.Traduc(21593)
+                    End If
+                End If
+            End If
+
+            If Columna.ColumnName = "Password" Then
+                Usuario.Password = Usuario.Password.Trim()
+                If Usuario.Password = "" Then
+                    MensajeError = Traducs.Traducs.Traduc(4080)
+                ElseIf Usuario.Password.Trim().Length < 8 And (Usuario.Password.Trim() <> "*" AndAlso Usuario.Password.Trim() <> "12345") Then
+                    MensajeError = Traducs.Traducs.Traduc(20745)
+                End If
+            End If
+        End If
+
+        If Tabla = 3 AndAlso Columna.ColumnName = "Comando" Then
+            If ComandoActual.LineaServidor = 5 OrElse ComandoActual.LineaServidor = 8 OrElse ComandoActual.LineaServidor = 10 Then
+                For Each Par As KeyValuePair(Of CommandCode, String) In ListaComandos
+                    If ComandoActual.Comando = CInt(Par.Key).ToString() Then
+                        Encontrado = True
+                        Exit For
+                    End If
+                Next
+                If Not Encontrado Then
+                    MensajeError = Traducs.Traducs.Traduc(17380)
+                End If
+            End If
+        End If
+
+    End Sub
+
+End Class

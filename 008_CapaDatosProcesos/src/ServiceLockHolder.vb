@@ -1,0 +1,14 @@
+Imports CapaUtil
+
+Partial Public Class ServiceLockHolder : Implements IDisposable
+
+    ''' <summary>
+    ''' Disposable holder of a local, a remote and a secondary lock; dispose every instance.
+    ''' </summary>
+    Private _lock As zClsBloqueo
+    Private _remoteLock As LockRecord
+
+    Private _secondaryLock As zClsBloqueo
+    Private _disposed As Boolean
+
+End Class

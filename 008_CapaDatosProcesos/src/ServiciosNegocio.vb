@@ -1,0 +1,620 @@
+Imports System.Dynamic
+Imports System.ServiceModel
+Imports BrabeRo.WebLink_Comandos_InOut
+Imports BrabeRo.WebLink_Enums
+
+<System.Diagnostics.DebuggerStepThrough>
+<System.CodeDom.Compiler.GeneratedCode("System.ServiceModel", "4.0.0.0")>
+<System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Advanced)>
+<MessageContract(WrapperName:="VentaNetaDiaNegocio", WrapperNamespace:="https://service.example/", IsWrapped:=True)>
+Public Class NetDailySalesRequest
+    ''' <summary>
+    ''' Order sets the position of each element inside the wrapper, from Date at 0 to ThirdText at
+    ''' 4. Moving the fields around in the class has no effect, but changing these numbers does.
+    ''' </summary>
+    <MessageBodyMember(Namespace:="https://service.example/", Order:=0)>
+    Public [Date] As Date
+    <MessageBodyMember(Namespace:="https://service.example/", Order:=1)>
+    Public Number As Integer
+    <MessageBodyMember(Namespace:="https://service.example/", Order:=2)>
+    Public FirstText As String
+    <MessageBodyMember(Namespace:="https://service.example/", Order:=3)>
+    Public SecondText As String
+    <MessageBodyMember(Namespace:="https://service.example/", Order:=4)>
+    Public ThirdText As String
+End Class
+
+<System.Diagnostics.DebuggerStepThrough>
+<System.CodeDom.Compiler.GeneratedCode("System.ServiceModel", "4.0.0.0")>
+<System.ComponentModel.EditorBrowsable(System.ComponentModel.EditorBrowsableState.Advanced)>
+<MessageContract(WrapperName:="VentaNetaDiaNegocioResponse", WrapperNamespace:="https://service.example/", IsWrapped:=True)>
+Public Class NetDailySalesResponse
+    ''' <summary>
+    ''' With IsNullable True, a missing result is written as an element marked xsi:nil instead of
+    ''' being left out, and it reads back as Nothing. Callers must test HasValue before using the
+    ''' amount.
+    ''' </summary>
+    <MessageBodyMember(Namespace:="https://service.example/", Order:=0)>
+    <System.Xml.Serialization.XmlElement(IsNullable:=True)>
+    Public VentaNetaDiaNegocioResult As Nullable(Of Decimal)
+End Class
+
+Public Class ServiceRegistry
+    ''' <summary>
+    ''' Shared means one instance per application domain, seen by every thread.
+    ''' </summary>
+    Private Shared _instance As ServiceRegistry
+    Private _articleSynchronizer As ArticleSynchronizer
+    Private _printJob As PrintJob2
+    Private _ticketFormatter As TicketFormatter
+    Private _documentTemplate As DocumentTemplate
+    Private _profileArticleService As ProfileArticleService
+    Private _invoicePrintRequest As InvoicePrintRequest
+    Private _receiptComposer As ReceiptComposer
+    Private _articleListBuilder As ArticleListBuilder
+    Private _articleFilter As ArticleFilter
+    Private _menuDescriptionLoader As MenuDescriptionLoader
+    Private _ticketPrintRequest As TicketPrintRequest
+    Private _labelBuilder As LabelBuilder
+    Private _profileSettings As ProfileSettings
+    Private _receiptBuilder As ReceiptBuilder
+    Private _stockMovement As StockMovement
+    Private _catalogGroup As CatalogGroup
+    Private _configRecord As ConfigRecord
+    Private _settingsReader As SettingsReader
+    Private _catalogIndex As CatalogIndex
+    Private _storeRegistry As StoreRegistry
+    Private _priceCatalog As PriceCatalog
+    Private _orderLineService As OrderLineService
+    Private _catalogHolder As CatalogHolder
+    Private _productCatalogState As ProductCatalogState
+    Private _invoiceCommandService As InvoiceCommandService
+    Private _priceRule As PriceRule
+    Private _paymentService As PaymentService2
+    Private _printerSettings As PrinterSettings2
+    Private _documentPrinter As DocumentPrinter
+    Private _settingsHolder As SettingsHolder
+    Private _receiptTemplate As ReceiptTemplate
+    Private _configPair As ConfigPair
+    Private _ticketLayout As TicketLayout
+    Private _imageEncoder As ImageEncoder
+    Private _stateHolder As StateHolder
+    Private _documentSalesQuery As DocumentSalesQuery
+    Private _textBatch As TextBatch
+    Private _configHolder As ConfigHolder
+    Private _requestEnvelope As RequestEnvelope
+    Private _planningBooker As PlanningBooker
+    Private _connectionHolder As ConnectionHolder
+    Private _documentBundle As DocumentBundle
+    Private _taxRule As TaxRule
+    Private _checkoutState As CheckoutState
+End Class
+
+Public Class ArticleService
+    ''' <summary>
+    ''' Shared, so there is one instance per application domain for all threads.
+    ''' </summary>
+    Private Shared _instance As ArticleService
+    Private _sessionContext As SessionContext
+    Private _sessionProvider As bcn
+    Private _sortClauseBuilder As SortClauseBuilder
+    Private _priceRules As PriceRules
+    Private _articleOrderMapper As ArticleOrderMapper
+    Private _articleRules As bcu
+    Private _customerData As CustomerData
+    Private _sessionData As SessionData
+    Private _sessionCarrier As SessionCarrier
+    Private _jwtValidator As CapaUtil.IJWTValidator
+    Private _sessionHolder As SessionHolder
+    Private _sharedConfig As SharedConfig
+    Private _passwordHasher As IPasswordHasher
+    Private _contextHolder As ContextHolder
+    Private _paqueteria As DominioCustomerAndFood_TPV.PaqueteriaTPV
+    Private _log As CapaUtil.ILog
+    Private _intListIndex As IntListIndex
+    Private _articleIndex As wt
+End Class
+
+Public Class ProfileSettings
+    Private _priceRules As PriceRules
+    Private _sortClauseBuilder As SortClauseBuilder
+    Private _articleRules As bcu
+    Private _sessionContext As SessionContext
+End Class
+
+Public Class ArticleFilter
+    Private _sessionContext As SessionContext
+    Private _priceRules As PriceRules
+    Private _sortClauseBuilder As SortClauseBuilder
+    Private _articleOrderMapper As ArticleOrderMapper
+    Private _filterText As String
+End Class
+
+Partial Public Class ProfileRecordSet
+    Implements IResultSet(Of ProfileRecordSet.ProfileStatus, TimeRecord)
+
+    Private _status As ProfileRecordSet.ProfileStatus
+    ''' <summary>
+    ''' Protected lets derived classes assign the data, while the status stays Private.
+    ''' </summary>
+    Protected _data As TimeRecord
+
+    ''' <summary>
+    ''' Every status enum here uses 0 for Ok, and an enum field that was never assigned also reads
+    ''' as 0, so a set whose status was never set reports success.
+    ''' </summary>
+    Public Enum ProfileStatus As Integer
+        ''' <summary>
+        ''' Pending at -2 sits below Failed and appears only in this enum.
+        ''' </summary>
+        Pending = -2
+        Failed = -1
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+    End Enum
+End Class
+
+Partial Public Class SupplementsProfileSet
+    Implements IResultSet(Of SupplementsProfileSet.SupplementsStatus, EccommerceSupplementsProfile)
+
+    Private _status As SupplementsProfileSet.SupplementsStatus
+    Private _data As EccommerceSupplementsProfile
+
+    Public Enum SupplementsStatus As Integer
+        Failed = -1
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+        Code4 = 4
+        Code5 = 5
+        Code6 = 6
+        Code7 = 7
+        Code8 = 8
+        Code9 = 9
+        Code10 = 10
+        Code11 = 11
+        Code12 = 12
+        Code13 = 13
+        Code14 = 14
+        Code15 = 15
+        Code16 = 16
+        Code17 = 17
+        Code18 = 18
+        Code19 = 19
+        Code20 = 20
+        Code21 = 21
+        Code22 = 22
+        Code23 = 23
+        Code24 = 24
+        Code25 = 25
+        Code26 = 26
+        Code27 = 27
+        Code28 = 28
+    End Enum
+End Class
+
+Partial Public Class ArticleListSet
+    Implements IResultSet(Of ArticleListSet.ArticleStatus, ArticleListData),
+               IRequestHandler(Of xwsOutputGetFullArticlesList)
+
+    ''' <summary>
+    ''' These fields are not ReadOnly and can be reassigned after construction. The error code is
+    ''' held separately from the status enum.
+    ''' </summary>
+    Private _status As ArticleListSet.ArticleStatus
+    Private _message As String
+    Private _errorCode As ErrorMessages.ErrorCode
+    Private _data As ArticleListData
+
+    Public Enum ArticleStatus As Integer
+        Failed = -1
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+        Code4 = 4
+        Code5 = 5
+        Code6 = 6
+        Code7 = 7
+        Code8 = 8
+        Code9 = 9
+        Code10 = 10
+        Code11 = 11
+        Code12 = 12
+        Code13 = 13
+        Code14 = 14
+        Code15 = 15
+        Code16 = 16
+        Code17 = 17
+        Code18 = 18
+        Code19 = 19
+        Code20 = 20
+        Code21 = 21
+    End Enum
+
+    Public Enum ArticleKind As Integer
+        None = 0
+        Kind1 = 1
+        Kind2 = 2
+        Kind3 = 3
+        Kind4 = 4
+        Kind5 = 5
+        Kind6 = 6
+        Kind7 = 7
+    End Enum
+End Class
+
+Public Class TimeRecord
+    Private _time As Date
+    Private _value As Integer
+End Class
+
+Public Interface IPasswordHasher
+    ''' <summary>
+    ''' The interface declares Decrypt as well as Encrypt, so any implementation must be able to
+    ''' reverse its own output.
+    ''' </summary>
+    Function Encrypt(ByVal text As String) As String
+    Function Decrypt(ByVal text As String) As String
+End Interface
+
+Partial Public Class LoginSet
+    Implements IResultSet(Of LoginSet.LoginStatus, AuthSessionResponse),
+               IRequestHandler(Of wsOutputLogin)
+
+    ''' <summary>
+    ''' ReadOnly fields can only be assigned in a constructor, so a LoginSet cannot change after it
+    ''' is built. ProfileRecordSet, ArticleListSet, ExportNoteSet and ItemSacSet do not have this
+    ''' guarantee.
+    ''' </summary>
+    Private ReadOnly _status As LoginSet.LoginStatus
+    Private ReadOnly _message As String
+    Private ReadOnly _data As AuthSessionResponse
+
+    Public Enum LoginStatus As Integer
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+    End Enum
+End Class
+
+Partial Public Class ProfileStatusSet
+    Implements IResultSet(Of ProfileStatusSet.StatusKind, StatusRecord)
+
+    Private ReadOnly _status As ProfileStatusSet.StatusKind
+    Private ReadOnly _message As String
+    Private ReadOnly _data As StatusRecord
+
+    ''' <summary>
+    ''' Failed is 1 here and in ExportKind, while other sets use -1 for Failed. A check such as
+    ''' status &lt; 0 misses failures from these two sets, so compare against Ok instead.
+    ''' </summary>
+    Public Enum StatusKind As Integer
+        Ok = 0
+        Failed = 1
+    End Enum
+End Class
+
+Public Class StatusRecord
+    Private _text As String
+    Private _value As Integer
+End Class
+
+Partial Public Class ExportSet
+    Implements IResultSet(Of ExportSet.ExportKind, AllergenList)
+
+    Private ReadOnly _status As ExportSet.ExportKind
+    Private ReadOnly _message As String
+    Private ReadOnly _data As AllergenList
+
+    Public Enum ExportKind As Integer
+        Ok = 0
+        Failed = 1
+    End Enum
+End Class
+
+Partial Public Class DocumentExportSet
+    Implements IResultSet(Of DocumentExportSet.DocumentExportKind, IDictionary(Of TipoDocumentoWebLink, IEnumerable(Of ExpandoObject))),
+               IRequestHandler(Of wsOutputExportDocumentsByExportProfile),
+               IRequestHandler(Of wsOutputExportStockAndSalesSummaryByExportProfile),
+               IRequestHandler(Of wsOutputExportManagmentDocumentsByExportProfile),
+               IRequestHandler(Of wsOutputExportPurchaseNotes)
+
+    ''' <summary>
+    ''' This one set serves four request output types through its IRequestHandler implementations,
+    ''' so a change to its status or message reaches all four exports.
+    ''' </summary>
+    Private ReadOnly _status As DocumentExportSet.DocumentExportKind
+    Private ReadOnly _message As String
+    Private ReadOnly _documentsByType As IDictionary(Of TipoDocumentoWebLink, IEnumerable(Of ExpandoObject))
+    ''' <summary>
+    ''' Decimal keys compare by value and ignore scale, so 1.0 and 1.00 land on the same entry.
+    ''' </summary>
+    Private ReadOnly _documentsByKey As IDictionary(Of Decimal, IEnumerable(Of ExpandoObject))
+    Private ReadOnly _documentByType As IDictionary(Of TipoDocumentoWebLink, ExpandoObject)
+    ''' <summary>
+    ''' ExpandoObject members are resolved at run time, so a misspelt property name fails only when
+    ''' it is read, not at compile time.
+    ''' </summary>
+    Private ReadOnly _document As ExpandoObject
+
+    Public Enum DocumentExportKind As Integer
+        Failed = -1
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+        Code4 = 4
+        Code5 = 5
+        Code6 = 6
+    End Enum
+End Class
+
+''' <summary>
+''' Each set binds TStatus to its own nested enum, so status codes from different sets are not
+''' comparable even when the numbers match.
+''' </summary>
+Public Interface IResultSet(Of TStatus, TData)
+    Function GetStatus() As TStatus
+    Function GetMessage() As String
+    Function GetData() As TData
+End Interface
+
+''' <summary>
+''' This is implemented once per output type, so a set handling several outputs has one
+''' FillDocuments for each type.
+''' </summary>
+Public Interface IRequestHandler(Of TOutput)
+    Sub FillDocuments(ByVal output As TOutput)
+    Function GetErrorCode() As ErrorMessages.ErrorCode
+    Function GetErrorText() As String
+End Interface
+
+Public Class SalesTree
+    Private _kind As SalesTree.SalesKind
+    Private _lines As List(Of SalesTree.SalesLine)
+
+    Public Enum SalesKind As Integer
+        None = 0
+        Kind1 = 1
+        Kind2 = 2
+        Kind3 = 3
+        Kind4 = 4
+    End Enum
+
+    Public Class SalesLine
+        Private _number As Integer
+        Private _amount As Decimal
+        ''' <summary>
+        ''' A line can carry several statuses at once. The List keeps insertion order and does not
+        ''' reject duplicates.
+        ''' </summary>
+        Private _statuses As List(Of SalesTree.SalesLine.LineStatus)
+
+        ''' <summary>
+        ''' Codes are plain Integers. Keep the existing numbers when adding new codes, since
+        ''' renumbering changes the meaning of any value already held as an Integer.
+        ''' </summary>
+        Public Enum LineStatus As Integer
+            Ok = 0
+            Code1 = 1
+            Code2 = 2
+            Code3 = 3
+            Code4 = 4
+            Code5 = 5
+            Code6 = 6
+            Code7 = 7
+            Code8 = 8
+            Code9 = 9
+            Code10 = 10
+            Code11 = 11
+            Code12 = 12
+            Code13 = 13
+            Code14 = 14
+            Code15 = 15
+            Code16 = 16
+            Code17 = 17
+            Code18 = 18
+            Code19 = 19
+            Code20 = 20
+            Code21 = 21
+            Code22 = 22
+            Code23 = 23
+            Code24 = 24
+            Code25 = 25
+            Code26 = 26
+            Code27 = 27
+            Code28 = 28
+            Code29 = 29
+            Code30 = 30
+            Code31 = 31
+            Code32 = 32
+            Code33 = 33
+            Code34 = 34
+            Code35 = 35
+            Code36 = 36
+            Code37 = 37
+            Code38 = 38
+            Code39 = 39
+            Code40 = 40
+            Code41 = 41
+            Code42 = 42
+            Code43 = 43
+            Code44 = 44
+            Code45 = 45
+            Code46 = 46
+            Code47 = 47
+            Code48 = 48
+            Code49 = 49
+            Code50 = 50
+            Code51 = 51
+            Code52 = 52
+            Code53 = 53
+            Code54 = 54
+            Code55 = 55
+            Code56 = 56
+            Code57 = 57
+            Code58 = 58
+            Code59 = 59
+            Code60 = 60
+            Code61 = 61
+            Code62 = 62
+            Code63 = 63
+            Code64 = 64
+            Code65 = 65
+            Code66 = 66
+            Code67 = 67
+            Code68 = 68
+        End Enum
+    End Class
+End Class
+
+Partial Public Class ArticlesProfileSet
+    Implements IResultSet(Of ArticlesProfileSet.ArticlesStatus, ProfileArticlesData),
+               IRequestHandler(Of wsOutputGetArticlesOfProfile)
+
+    Private ReadOnly _status As ArticlesProfileSet.ArticlesStatus
+    Private ReadOnly _message As String
+    Private ReadOnly _data As ProfileArticlesData
+
+    Public Enum ArticlesStatus As Integer
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+        Code4 = 4
+        Code5 = 5
+        Code6 = 6
+        Code7 = 7
+        Code8 = 8
+        Code9 = 9
+        Code10 = 10
+        Code11 = 11
+        Code12 = 12
+        Code13 = 13
+    End Enum
+End Class
+
+Partial Public Class DepartmentSet
+    Implements IResultSet(Of DepartmentSet.DepartmentStatus, DepartmentProfileList),
+               IRequestHandler(Of wsOutputGetDepartmentListOfProfile),
+               IRequestHandler(Of LantaZa.WebLink_ComandosEncriptados_InOut.wsOutputGetDepartmentsPlanningPeluquerias)
+
+    Private ReadOnly _status As DepartmentSet.DepartmentStatus
+    Private ReadOnly _message As String
+    Private ReadOnly _data As DepartmentProfileList
+
+    Public Enum DepartmentStatus As Integer
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+    End Enum
+End Class
+
+Partial Public Class SupplementsSet
+    Implements IResultSet(Of SupplementsSet.SupplementStatus, SupplementList),
+               IRequestHandler(Of wsOutputGetSupplementsProfiles)
+
+    Private ReadOnly _status As SupplementsSet.SupplementStatus
+    Protected ReadOnly _data As SupplementList
+
+    Public Enum SupplementStatus As Integer
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+    End Enum
+End Class
+
+Partial Public Class PlanningSet
+    Implements IResultSet(Of PlanningSet.PlanningStatus, PlanningData)
+
+    Private ReadOnly _status As PlanningSet.PlanningStatus
+    Private ReadOnly _data As PlanningData
+
+    Public Enum PlanningStatus As Integer
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+    End Enum
+End Class
+
+Partial Public Class ExportNoteSet
+    Implements IResultSet(Of ExportNoteSet.ExportNoteStatus, ExportNoteData)
+
+    Private _status As ExportNoteSet.ExportNoteStatus
+    Private _data As ExportNoteData
+
+    Public Enum ExportNoteStatus As Integer
+        Failed = -1
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+        Code4 = 4
+        Code5 = 5
+        Code6 = 6
+        Code7 = 7
+    End Enum
+End Class
+
+Partial Public Class ItemSacSet
+    Implements IResultSet(Of ItemSacSet.ItemSacStatus, ItemSacData),
+               IRequestHandler(Of wsOutputGetItemSAC)
+
+    Private _status As ItemSacSet.ItemSacStatus
+    Private _data As ItemSacData
+
+    Public Enum ItemSacStatus As Integer
+        Ok = 0
+        Code1 = 1
+        Code2 = 2
+        Code3 = 3
+        Code4 = 4
+        Code5 = 5
+    End Enum
+End Class
+
+Public Class ProfileArticlesData
+    ''' <summary>
+    ''' An IEnumerable may be lazy, so enumerating it twice can run its source twice. _count is
+    ''' stored separately, and nothing here keeps it equal to the sequence length.
+    ''' </summary>
+    Private _articles As IEnumerable(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalProfileArticlesDataType)
+    Private _count As Integer
+End Class
+
+Public Class PlanningData
+    Private _amount As Decimal
+    Private _text As String
+    Private _ids As IEnumerable(Of Long)
+End Class
+
+Public Class ExportNoteData
+    Private _amount As Decimal
+    Private _text As String
+    Private _supplements As IEnumerable(Of IExportSupplementDataType)
+End Class
+
+Public Class FlagData
+    Private _value As Integer
+    Private _flag As Boolean
+End Class
+
+Public Class ItemSacData
+    Private _itemId As Long
+    Private _dimensions As IList(Of SAC_DimensionInfo)
+    Private _text As String
+End Class
+
+Public Class ArticleListData
+    ''' <summary>
+    ''' As in ProfileArticlesData, _count is not tied to the length of _articles.
+    ''' </summary>
+    Private _articles As IEnumerable(Of EccommerceArticleListDataType)
+    Private _count As Integer
+End Class

@@ -1,0 +1,370 @@
+Imports BrabeRo
+Imports CapaDatos
+Imports DominioCustomerAndFood_TPV
+
+Partial Public Class SyleNexPublisher
+
+#Region "Propiedades"
+
+    Private _imageUrlCache As Dictionary(Of String, String)
+    Private _allergenTable As DsCartaElectronica_Alergias.CartaElectronica_AlergiasDataTable
+    Private _session As ProcessingSession
+    Private _sessionCarrier As SessionCarrier
+    Private _establishmentId As String
+    Private _establishmentKey As String
+    Private _photoManager As CapaUtil.ClsFotografiasSyleNex
+
+#End Region
+
+#Region "Metodos"
+
+    ''' <summary>
+    ''' Sends the profile's setup to the remote service and returns the first error message met, or
+    ''' "" when everything was sent. Steps already sent stay on the server when a later step fails.
+    ''' </summary>
+    Public Async Function PublishAsync(_profileCode As Decimal, _publishConnectionData As Boolean, _publishMenus As Boolean) As Task(Of String)
+
+        ServiceRegistry.abwk().bejr.lmh()
+        Dim _connection As New ClienteConexion()
+        Dim connectionError As String = bkge(_connection)
+        If Not String.IsNullOrEmpty(connectionError) Then
+            Return connectionError
+        End If
+
+        Dim _profileLoader As New ProfileRecordLoader(True, True, True)
+        _profileLoader.Leer(New Object() {_profileCode})
+        If _profileLoader.vcb Is Nothing Then
+            Return "El perfil Customer & Food que ha seleccionado no existe."
+        End If
+
+        Dim _host As String = _profileLoader.vcb.IP_Publica
+        Dim _port As Integer = CInt(_profileLoader.vcb.PuertoPublico)
+        Dim _login As String = _profileLoader.vcb.Login
+        Dim _password As String = _profileLoader.vcb.Password
+        Dim _employeeId As Integer = CInt(_profileLoader.vcb.Empleado)
+        Dim _terminalId As Integer = CInt(_profileLoader.vcb.Terminal_Asociado)
+
+        ' A non-empty value for this profile code replaces the profile's public IP. Only the host
+        ' is replaced; the port still comes from the profile.
+        Dim overrideHost As String = AppConfig.erd.atlw(CInt(_profileCode))
+        If Not String.IsNullOrEmpty(overrideHost) Then
+            _host = overrideHost
+        End If
+
+        Dim _serverConfig As New ServerConfigValidator()
+        ' This fails when either the read fails or it returns no rows. The message shows the
+        ' terminal id and the text looked up for it.
+        If Not _serverConfig.Leer(New Object() {_terminalId}) OrElse Not _serverConfig.HayDatos() Then
+            Return String.Format("Falta configurar los servicios web del terminal: ({0} - {1})", _terminalId, TerminalMaintenanceValidator.akeb(CDec(_terminalId)))
+        End If
+        Dim messageServerIp As String = _serverConfig.vdm.IP_ServidorMensajes
+
+        Dim _tempImageDirectory As New IO.DirectoryInfo(CapaUtil.zClsAplicacion.Rutas.TempPublicacionImagenesCAF)
+        Dim _callWaiterEnabled As Boolean = _profileLoader.vcb.LlamarAlCamarero
+        Dim _appType As EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF = CType(CInt(_profileLoader.vcb.Tipo_Funcionamiento), EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF)
+        ' Only pickup, order-and-pay and delivery need a web payment gateway. Other modes skip the
+        ' block at 87 and publish gateway type None.
+        Dim requiresPaymentGateway As Boolean = (_appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.PedidoRecogida OrElse
+                                                 _appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.PedidoYPago OrElse
+                                                 _appType = EstructuraConfiguracionArranqueApp_VB.EnumTipoAplicacionCAF.PedidoDomicilio)
+        ' Test mode is on if either the global flag or the profile flag is set.
+        Dim _testMode As Boolean = AppConfiguration.absc() OrElse _profileLoader.vcb.ActivarModoTest
+        Dim _allowSeparateBilling As Boolean = _profileLoader.vcb.PedirPagarPorSeparado
+        Dim _allowPartialPayment As Boolean = _profileLoader.vcb.PermitirPagarPorPartes
+        Dim _profileTag As String = ""
+        Dim _translationBuilder As New LookupCache(Me)
+        Dim _languages As New List(Of DatosIdiomas)()
+        Dim _salonPrices As New List(Of SalonPriceRule)()
+        Dim _tableAdapter As New CapaUtil.zTableAdapter()
+
+        ' One SalonPriceRule is kept per price row whose salon exists. Rows pointing to a salon
+        ' missing from Salones are dropped without error, so no card is published for them.
+        For Each priceRow As DsConfig_SyleNex.Config_SyleNex_PreciosRow In _profileLoader.Lin(2).Select()
+            Dim salons As New DsSalones.SalonesDataTable()
+            _tableAdapter.Fill(salons, "*", salons.TableName, String.Format("{0}='{1}'", salons.CodigoColumn.ColumnName, CInt(priceRow.Codigo_Salon)), "", False, True, "")
+            Dim salon As DsSalones.SalonesRow = CType(salons.Select().FirstOrDefault(), DsSalones.SalonesRow)
+            If salon IsNot Nothing Then
+                _salonPrices.Add(New SalonPriceRule() With {._profileCode = CInt(priceRow.Codigo_PerfilPlus), ._salonCode = CInt(priceRow.Codigo_Salon), ._priceType = CInt(priceRow.Tipo_Precio), ._surcharge = salon.Recargo})
+            End If
+        Next
+
+        Dim _orderEndType As WebLink_Comandos_InOut.EnumOrderEndType = CType(CInt(_profileLoader.vcb.Tipo_Cierre), WebLink_Comandos_InOut.EnumOrderEndType)
+        Dim _gatewayType As WebLink_Comandos_InOut.EnumPaymentGatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.None
+        Dim paymentForms As New PaymentFormNames()
+        paymentForms.Leer(New Object() {_profileLoader.vcb.Forma_Pago})
+
+        If requiresPaymentGateway Then
+            If Not paymentForms.HayDatos() Then
+                Return "Forma de pago no configurada."
+            End If
+            If paymentForms.aiit.Tipo_FP <> 13D Then
+                Return "La forma de pago configurada no es de tipo 'Pasarela Web'"
+            End If
+            Dim gatewayConfig As DsConfigPasarelaPago.Config_VisaPaylinkRow = GatewayConfigData.agtf(CapaUtil.zClsAplicacion.TerminalPorDefecto)
+            If gatewayConfig Is Nothing Then
+                Return "Pasarela de Pago no configurada. Por favor configurela en Utilidades -> Configuración Periféricos -> Configuración Pasarelas de Pago"
+            End If
+            ' A Tipo_Pasarela_Web value outside 0 to 3 leaves the gateway type as None without an
+            ' error.
+            Select Case paymentForms.aiit.Tipo_Pasarela_Web
+                Case 0D
+                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.None
+                Case 1D
+                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.Redsys
+                Case 2D
+                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.EcopaynetWeb
+                    ' The Ecopaynet Web credentials must be blank exactly when the profile's own
+                    ' test flag is on. Blank credentials with the flag off are rejected, and so
+                    ' are filled credentials with the flag on. The global flag folded into
+                    ' _testMode plays no part here.
+                    If (gatewayConfig IsNot Nothing AndAlso String.IsNullOrEmpty(gatewayConfig.UsuarioEcopaynetWeb) AndAlso String.IsNullOrEmpty(gatewayConfig.PasswordEcopaynetWeb)) <> _profileLoader.vcb.ActivarModoTest Then
+                        If _profileLoader.vcb.ActivarModoTest Then
+                            Return "El modo test únicmente funciona con la pasarela Ecopaynet Web configurada con el usuario y el password en blanco (pasarela de pago en modo pruebas)."
+                        End If
+                        Return "Por favor, para continuar, configure la pasarela de pago de Ecopaynet Web."
+                    End If
+                Case 3D
+                    _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.Paylink
+            End Select
+        End If
+
+        ' Every configuration check above returns before this point, so a setup error leaves the
+        ' remote data as it was.
+        Await syp(_connection)
+        ' From here on the establishment's remote data has been cleared, and any later return
+        ' leaves it only partly filled.
+        Await _connection.BorrarTodoAsync()
+
+        _session.tih(_profileCode, _tempImageDirectory)
+        _languages = _session.tih().Select(Function(item) New DatosIdiomas() With {.Codigo = item.Codigo, .Ruta_Grafico = item.Ruta_Grafico}).ToList()
+
+        For Each _currentLanguage As DatosIdiomas In _languages
+            _currentLanguage.Ruta_Grafico = Await syp(_connection, _currentLanguage.Ruta_Grafico)
+        Next
+
+        ' This check runs after the remote data has been cleared. Without languages, no
+        ' translation or menu card can be sent.
+        If _languages Is Nothing OrElse Not _languages.Any() Then
+            Return "No hay idiomas configurados."
+        End If
+
+        Try
+            Dim phone As String = _profileLoader.vcb.Telefono
+            Dim email As String = _profileLoader.vcb.Email
+            Dim establishmentName As String = _profileLoader.vcb.Nombre_Establicimiento
+            Dim businessName As String = _profileLoader.vcb.Razon_Social
+            ' For example: "Calle Mayor 1, Soria - 42001 (Soria)".
+            Dim address As String = String.Format("{0}, {1} - {2} ({3})", _profileLoader.vcb.Direccion, _profileLoader.vcb.Poblacion, _profileLoader.vcb.Codigo_Postal, _profileLoader.vcb.Provincia)
+            Dim taxId As String = _profileLoader.vcb.NIF
+            Dim contactPhone As String = phone
+            Dim contactEmail As String = email
+            Dim websiteUrl As Uri = Nothing
+            Dim purchaseTermsUrl As Uri = Nothing
+            Dim latitude As Double = CDbl(_profileLoader.vcb.Latitud)
+            Dim longitude As Double = CDbl(_profileLoader.vcb.Longitud)
+            Dim allowedRadius As Integer = CInt(_profileLoader.vcb.RadioPermitido)
+            Dim invoiceMailDesign As CapaUtil.ClsDisenyosEmailHtml = CapaUtil.ClsDisenyosEmailHtml.CrearGeneradorMailParaImpresion(CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo.EmailFacturaSyleNex)
+            ' Invoices are offered to diners only when the terminal has billing configuration and
+            ' the invoice email design file exists on disk.
+            Dim canSendInvoices As Boolean = BillingConfigHelper.akvb(CDec(_terminalId)) IsNot Nothing AndAlso IO.File.Exists(invoiceMailDesign.RutaDisenyo)
+
+            If Not Await _connection.GuardarDatosArranqueAsync(_establishmentKey, New EstructuraConfiguracionArranqueApp_VB() With {
+                .TipoAplicacion = _appType,
+                .Idiomas = _languages,
+                .ModoTestActivado = _testMode,
+                .MostrarBotonLlamarAlCamarero = _callWaiterEnabled AndAlso Not String.IsNullOrEmpty(_serverConfig.vdm.IP_ServidorMensajes),
+                .DatosConfiguracionComanda = New DatosConfiguracionComanda_VB() With {
+                    .OrderEndType = _orderEndType,
+                    .PermitirPedirPagarPorSeparado = _allowSeparateBilling,
+                    .PermitirPagarPorPartes = _allowPartialPayment,
+                    .PermitirEnviarFacturasAlConsumidor = canSendInvoices},
+                .MostrarDescripcionIdiomas = _profileLoader.vcb.MostrarDesc_SelecIdioma,
+                .Establecimiento = New DatosEstablecimiento() With {
+                    .Nombre = establishmentName,
+                    .Direccion = address,
+                    .RazonSocial = businessName,
+                    .Nif = taxId,
+                    .TelefonoContacto = contactPhone,
+                    .EmailContacto = contactEmail,
+                    .Url_WebEstablecimiento = websiteUrl,
+                    .Url_CondicionesCompra = purchaseTermsUrl,
+                    .Latitud = latitude,
+                    .Longitud = longitude,
+                    .RadioPermitidoEnMetros = allowedRadius,
+                    .UrlFoto_Portada = Await syp(_connection, _profileLoader.vcb.ImagenPortada)},
+                .Pasarela = New DatosPasarelaPago() With {
+                    .IdFormaDePagoRENVEREL = CLng(_profileLoader.vcb.Forma_Pago),
+                    .TipoPasarela = _gatewayType}}) Then
+                Return "Error publicando los datos de arranque de la aplicación."
+            End If
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+
+        Dim translations As New List(Of DatosTraduccion)()
+        For Each language As DatosIdiomas In _languages
+            ' The same Int2Guid mapping keys the menu cards at 230, so translations and cards
+            ' refer to the same language id.
+            Dim languageGuid As String = GuidUtils_VB.Int2Guid(language.Codigo).ToString()
+            ' A non-empty result is an error and stops the run before any translation is sent.
+            Dim loadError As String = _translationBuilder.__n9847b334958a02e21b3aee82(CDec(language.Codigo))
+            If Not String.IsNullOrEmpty(loadError) Then
+                Return loadError
+            End If
+            For Each literalRow As CapaDatosProcesos.DsConfigTraduccionLiterales.TraduccionLiteralesRow In _translationBuilder.__na1d149d2d52edcb9153882f8().Select()
+                translations.Add(New DatosTraduccion() With {
+                    .Codigo = Guid.NewGuid(),
+                    .CodigoTraduccion = literalRow.Id.ToString(),
+                    .CodigoIdioma = languageGuid,
+                    .Traduccion = If(literalRow.Traduccion.Length > 0, literalRow.Traduccion, literalRow.Literal)})
+            Next
+        Next
+
+        Try
+            If Not Await _connection.GuardarTraducciones(_establishmentKey, New EstructuraConfiguracionTraducciones_VB() With {.Traducciones = translations}) Then
+                Return "Error publicando los idiomas."
+            End If
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+
+        ' Host (after any override), port, login, password, employee and terminal are sent only
+        ' when the caller asks for them.
+        If _publishConnectionData Then
+            Try
+                If Not Await _connection.GuardarDatosConexionEstablecimiento(_establishmentKey, New EstructuraConfiguracionConexionEstablecimiento_VB() With {
+                    .DatosConexion = New DatosConexionEstablecimiento() With {
+                        .IpDns = _host,
+                        .Puerto = _port,
+                        .Usuario = _login,
+                        .Password = _password,
+                        .EmpleadoID = _employeeId,
+                        .CodigoTerminal = _terminalId}}) Then
+                    Return "Error publicando la configuración de conexión con el TPV"
+                End If
+            Catch ex As Exception
+                Return ex.Message
+            End Try
+        End If
+
+        If _publishMenus Then
+            For Each _salonPrice As SalonPriceRule In _salonPrices
+                ' The card key is built from the salon code, not the article profile code. Two
+                ' salons sharing one article profile still get separate cards.
+                Dim _profileGuid As String = GuidUtils_VB.Int2Guid(_salonPrice._salonCode).ToString()
+                Dim _priceType As Integer = _salonPrice._priceType
+                Dim _catalogRepository As New JalsavelndaDataLoader(_tempImageDirectory, _profileTag, True)
+                _catalogRepository.LoadProfile(_salonPrice._profileCode)
+                ' For example, temp directory C:\Tmp and profile 4 give "C:\Tmp\perfil4\plus\".
+                Dim _plusPhotoPath As String = String.Format("{0}\perfil{1}\plus\", _tempImageDirectory, _salonPrice._profileCode)
+
+                For Each _language As DatosIdiomas In _languages
+                    Dim _languageGuid As String = GuidUtils_VB.Int2Guid(_language.Codigo).ToString()
+                    ' These lists are fresh for each card. The duplicate checks here and in
+                    ' PublishArticlesAsync only hold within one salon and language.
+                    Dim _departments As New List(Of DatosDepartamento)()
+                    Dim _articles As New List(Of DatosArticulo)()
+                    Dim _supplementGroups As New List(Of DatosAgrupacionSuplementos)()
+                    Dim _commentGroups As New List(Of DatosAgrupacionComentarios)()
+                    Dim _menus As New List(Of DatosMenu)()
+
+                    Dim _profileDepartments As DsArticulosJalsavelnda.VistaJalsavelndaDepartamentosPerfilRow() = _catalogRepository.bksn(_language.Codigo)
+                    ' While AppConfiguration.absc() is true, the card is capped: 3 departments, 2
+                    ' linked departments each, and 5 articles per department or sub-department.
+                    If AppConfiguration.absc() AndAlso _profileDepartments.Length > 3 Then
+                        _profileDepartments = _profileDepartments.Take(3).ToArray()
+                    End If
+                    ' A language with no departments gets no card for this salon.
+                    If _profileDepartments.Length <= 0 Then
+                        Continue For
+                    End If
+
+                    Dim _departmentTable As New DsDepartamentos.DepartamentosDataTable()
+                    ' For example, departments 3 and 7 give "Codigo IN (3, 7)". The check at 241
+                    ' guarantees the list is never empty.
+                    Dim departmentFilter As String = String.Format("{0} IN ({1})", _departmentTable.CodigoColumn.ColumnName, String.Join(", ", _profileDepartments.Select(Function(row) row.Cod_Departamento)))
+                    _tableAdapter.Fill(_departmentTable, "*", _departmentTable.TableName, departmentFilter, "", False, True, "")
+
+                    For Each _departmentRow As DsArticulosJalsavelnda.VistaJalsavelndaDepartamentosPerfilRow In _profileDepartments
+                        ' A department listed twice in the view is added once; the first
+                        ' occurrence wins.
+                        If _departments.Exists(Function(department) department.Codigo = _departmentRow.Cod_Departamento) Then
+                            Continue For
+                        End If
+
+                        Dim departmentData As DsDepartamentos.DepartamentosRow = CType(_departmentTable.Select(String.Format("{0} = {1}", _departmentTable.CodigoColumn.ColumnName, _departmentRow.Cod_Departamento)).FirstOrDefault(), DsDepartamentos.DepartamentosRow)
+                        Dim _parentDepartment As New DatosDepartamento() With {
+                            .Codigo = _departmentRow.Cod_Departamento,
+                            .Nombre = _departmentRow.Descripcion,
+                            .RutaImagen = Await syp(_connection, departmentData?.RutaGrafico_SyleNex)}
+
+                        Dim _linkedDepartments As DsArticulosJalsavelnda.VistaJalsavelndaDepAsociadosPerfilRow() = _catalogRepository.adkb(_language.Codigo, _departmentRow.Cod_Departamento)
+                        If AppConfiguration.absc() AndAlso _linkedDepartments.Length > 2 Then
+                            _linkedDepartments = _linkedDepartments.Take(2).ToArray()
+                        End If
+
+                        If _linkedDepartments IsNot Nothing AndAlso _linkedDepartments.Length > 0 Then
+                            Dim _linkedDepartmentTable As New DsDepartamentos.DepartamentosDataTable()
+                            Dim linkedFilter As String = String.Format("{0} IN ({1})", _linkedDepartmentTable.CodigoColumn.ColumnName, String.Join(", ", _linkedDepartments.Select(Function(row) row.SubDepartamento)))
+                            _tableAdapter.Fill(_linkedDepartmentTable, "*", _linkedDepartmentTable.TableName, linkedFilter, "", False, True, "")
+                            Dim _subDepartments As New List(Of DatosDepartamento)()
+
+                            For Each _subDepartmentRow As DsArticulosJalsavelnda.VistaJalsavelndaDepAsociadosPerfilRow In _linkedDepartments
+                                Dim subDepartmentData As DsDepartamentos.DepartamentosRow = CType(_linkedDepartmentTable.Select(String.Format("{0} = {1}", _linkedDepartmentTable.CodigoColumn.ColumnName, _subDepartmentRow.SubDepartamento)).FirstOrDefault(), DsDepartamentos.DepartamentosRow)
+                                _subDepartments.Add(New DatosDepartamento() With {
+                                    .Codigo = _subDepartmentRow.SubDepartamento,
+                                    .Nombre = _subDepartmentRow.Descripcion,
+                                    .SubDepartamentos = New List(Of DatosDepartamento)(),
+                                    .RutaImagen = Await syp(_connection, subDepartmentData?.RutaGrafico_SyleNex)})
+
+                                Dim subDepartmentArticles As DsArticulosJalsavelnda.VistaJalsavelndaArticulosPerfilRow() = _catalogRepository.bksp(_language.Codigo, _subDepartmentRow.SubDepartamento)
+                                If AppConfiguration.absc() AndAlso subDepartmentArticles.Length > 5 Then
+                                    subDepartmentArticles = subDepartmentArticles.Take(5).ToArray()
+                                End If
+                                ' Sub-department articles go into the same _articles list first.
+                                ' An article shared with the parent keeps the entry made here.
+                                Await PublishArticlesAsync(_connection, _profileTag, _priceType, _catalogRepository, _plusPhotoPath, _language, _articles, _supplementGroups, _commentGroups, _menus, _departmentRow, subDepartmentArticles)
+                            Next
+
+                            _parentDepartment.SubDepartamentos = _subDepartments
+                        End If
+
+                        _departments.Add(_parentDepartment)
+
+                        Dim departmentArticles As DsArticulosJalsavelnda.VistaJalsavelndaArticulosPerfilRow() = _catalogRepository.bksp(_language.Codigo, _departmentRow.Cod_Departamento)
+                        If AppConfiguration.absc() AndAlso departmentArticles.Length > 5 Then
+                            departmentArticles = departmentArticles.Take(5).ToArray()
+                        End If
+                        Await PublishArticlesAsync(_connection, _profileTag, _priceType, _catalogRepository, _plusPhotoPath, _language, _articles, _supplementGroups, _commentGroups, _menus, _departmentRow, departmentArticles)
+                    Next
+
+                    Dim menuCard As New EstructuraConfiguracionCarta_VB() With {
+                        .CodigoPerfilArticulos = _salonPrice._profileCode,
+                        .Departamentos = _departments,
+                        .Articulos = _articles,
+                        .Suplementos = _supplementGroups,
+                        .Comentarios = _commentGroups,
+                        .Menus = _menus,
+                        .RecargoSalon = _salonPrice._surcharge,
+                        .PermitirPreciosZero = AppConfig.eml.atdz}
+
+                    Try
+                        ' One save is made per salon rule and language, keyed by establishment,
+                        ' salon Guid and language Guid.
+                        If Not Await _connection.GuardarDatosAsync(_establishmentKey, _profileGuid, _languageGuid, menuCard) Then
+                            Return "Error guardando los datos en el servidor Customers & Food"
+                        End If
+                    Catch ex As Exception
+                        Return ex.Message
+                    End Try
+                Next
+            Next
+        End If
+
+        Return ""
+
+    End Function
+
+#End Region
+
+End Class

@@ -1,0 +1,10 @@
+Imports Nancy.Authentication.Stateless
+Imports Nancy
+
+Public Class SyleNexServerHost
+  Inherits ServerHost
+  ''' <summary>
+  ''' Its own context field, distinct from the private one in ServerHost.
+  ''' </summary>
+  Private _contexto As ContextHolder
+End Class

@@ -1,0 +1,30 @@
+Imports CapaDatos.DsDepartamentosTerminales
+Imports CapaDatos.VatDataSet
+Imports CapaDatos.DsSeriesTpv
+Imports CapaDatos.DsTerminales
+
+Public MustInherit Class TerminalSeriesBase
+
+    ' Variables comunes a todas las series.
+    Private _terminalSeriesTable As TerminalesSeriesDataTable
+    ''' <summary>
+    ''' The rows are Protected for subclasses, while their tables stay Private to this base.
+    ''' </summary>
+    Protected _terminalSeriesRow As TerminalesSeriesRow
+
+    Private _seriesTable As SeriesTpvDataTable
+    Protected _seriesRow As SeriesTpvRow
+
+    Private _vatTable As IvaDataTable
+    Private _departmentLinesTable As DepartamentosTerminales_LineasDataTable
+
+    Private _taxBase As Decimal
+
+    ''' <summary>
+    ''' Every derived series type must implement setup validation and both formatting methods.
+    ''' </summary>
+    Protected MustOverride Function ValidateSetup(TerminalesSeries As TerminalesSeriesDataTable, Series As SeriesTpvDataTable, LineasDepartamentos As DepartamentosTerminales_LineasDataTable) As Boolean
+    Public MustOverride Function BuildSeriesCode(Valor As String) As String
+    Public MustOverride Function FormatSeriesLabel(Valor As String) As String
+
+End Class

@@ -1,0 +1,6 @@
+Imports BrabeRo
+
+Namespace Tpv.tpvWeb
+
+
+End Namespace

@@ -1,0 +1,10 @@
+Imports LantaZa.WebLink_ComandosEncriptados_InOut
+Imports CapaUtil
+
+''' <summary>
+''' Declares only its input and output types for updating programmed price configurations.
+''' </summary>
+Public Class UpdateProgramedPricesConfigurationCommand
+    Inherits RenverelSocketCommand(Of wsInputUpdateProgramedPricesConfiguration, wsOutputUpdateProgramedPricesConfiguration)
+
+End Class

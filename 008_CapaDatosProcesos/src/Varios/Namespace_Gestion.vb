@@ -1,0 +1,7 @@
+Imports CapaDatos
+Imports BrabeRo
+
+Namespace Varios
+
+
+End Namespace

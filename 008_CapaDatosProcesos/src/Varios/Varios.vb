@@ -1,0 +1,4 @@
+Namespace Varios
+
+
+End Namespace

@@ -1,0 +1,11 @@
+''' <summary>
+''' Disposable; _disposed and _abierto are separate flags, both False initially.
+''' </summary>
+Public Class VisorCliente : Implements System.IDisposable
+
+#Region " Miembros "
+  Private _disposed As Boolean
+  Private _abierto As Boolean
+#End Region
+
+End Class

@@ -1,0 +1,242 @@
+Imports System.Threading
+
+Public Class ProgressForm
+    Dim _layoutData As PrintLayoutData
+
+    Dim _startTime As DateTime
+    Dim _endTime As DateTime
+    Dim _isRunning As Boolean
+    ''' <summary>
+    ''' Progress(Of T) captures the SynchronizationContext that is current when it is constructed.
+    ''' If it is created on the UI thread, its reports run there and may touch controls directly.
+    ''' </summary>
+    Private _progress As Progress(Of String)
+    ''' <summary>
+    ''' CancellationTokenSource is IDisposable. On .NET Framework 4.7.2 a cancelled source cannot be
+    ''' reset, so each run needs a new one.
+    ''' </summary>
+    Private _cancellation As CancellationTokenSource
+    Private _workerTask As Task
+    Private _lastMessage As String
+
+End Class
+
+Partial Public Class SessionHandle
+    Implements IDisposable
+    Private _sessionId As String
+    ''' <summary>
+    ''' Dispose-pattern flag that makes cleanup run at most once.
+    ''' </summary>
+    Private _disposedValue As Boolean
+
+    Public ReadOnly Property SessionId() As String
+        Get
+            Return _sessionId
+        End Get
+    End Property
+End Class
+
+Public Class EndpointRegistry
+    ''' <summary>
+    ''' Shared, so a single dictionary serves the whole process and every EndpointRegistry instance.
+    ''' </summary>
+    Private Shared _entries As Dictionary(Of Integer, EndpointEntry)
+    Private Shared _instance As EndpointRegistry
+
+    Private Class EndpointEntry
+
+
+        Private _filePath As String
+        ''' <summary>
+        ''' Const, so every entry uses the same file name.
+        ''' </summary>
+        Private Const EndpointFileName = "endpointhestia.txt"
+
+        Private _id As Integer
+        Private _baseUrl As String
+        Private _userName As String
+        Private _password As String
+        Private _clientId As String
+        Private _token As String
+        ''' <summary>
+        ''' The key is a Decimal. 21D and 21.00D compare equal and hash alike, so either one finds
+        ''' the same entry.
+        ''' </summary>
+        Private _taxIds As Dictionary(Of Decimal, String)
+        Private _establishmentId As String
+        Private _log As CapaUtil.ILog
+        Private _timeout As Integer
+
+    End Class
+
+
+End Class
+
+Public Class ItemNode
+
+    Private _id As Integer
+    Private _parentId As Integer
+    Private _name As String
+    Private _detail As String
+    Private _key As String
+    ''' <summary>
+    ''' The parent link is an Integer id and the children are held directly, so the two must be kept
+    ''' consistent by whoever builds the tree.
+    ''' </summary>
+    Private _children As List(Of ItemNode)
+    Private _parameters As List(Of LantaZa.WebLink_ComandosEncriptados_InOut.ParametroListado)
+
+    Private _featureToggles As IEnumerable(Of FeatureToggle)
+    Private _paymentStatuses As IEnumerable(Of PaymentStatus)
+
+End Class
+
+Namespace ClearOne.Configuracion
+    <Serializable()>
+    Public Class ClsClearOnePOCOConfig
+        Private _Puerto As Integer
+        Private _Cliente As Integer
+        Private _Tienda As Integer
+        Private _Tpv As Integer
+        Private _DCC As Boolean
+
+        ''' <summary>
+        ''' Bindable(True) marks the property as a target for data binding.
+        ''' </summary>
+        <System.ComponentModel.Bindable(True)>
+        Public Property Puerto() As Integer
+            Get
+                Return _Puerto
+            End Get
+            Set(ByVal Value As Integer)
+                _Puerto = Value
+            End Set
+        End Property
+
+        <System.ComponentModel.Bindable(True)>
+        Public Property Cliente() As Integer
+            Get
+                Return _Cliente
+            End Get
+            Set(ByVal Value As Integer)
+                _Cliente = Value
+            End Set
+        End Property
+
+        <System.ComponentModel.Bindable(True)>
+        Public Property Tienda() As Integer
+            Get
+                Return _Tienda
+            End Get
+            Set(ByVal Value As Integer)
+                _Tienda = Value
+            End Set
+        End Property
+
+        <System.ComponentModel.Bindable(True)>
+        Public Property Tpv() As Integer
+            Get
+                Return _Tpv
+            End Get
+            Set(ByVal Value As Integer)
+                _Tpv = Value
+            End Set
+        End Property
+
+        <System.ComponentModel.Bindable(True)>
+        Public Property DCC() As Boolean
+            Get
+                Return _DCC
+            End Get
+            Set(ByVal Value As Boolean)
+                _DCC = Value
+            End Set
+        End Property
+    End Class
+End Namespace
+
+Partial Public Class TransactionRecord
+    Implements IPaymentOperation
+
+    Private _clientId As Integer
+    Private _shopId As Integer
+    Private _terminalId As Integer
+    Private _referenceCode As String
+    Private _authorization As String
+    Private _amount As Decimal
+    Private _appliedAmount As Decimal
+    Private _tipAmount As Decimal
+    Private _currency As String
+    Private _description As String
+    Private _cardNumber As String
+    Private _response As String
+    Private _date As Date
+    Private _operation As PaymentGatewayManager.Operacion
+    Private _approved As Boolean
+
+End Class
+
+Public Class RetryPolicy
+
+    Private _maxRetries As Integer
+    ''' <summary>
+    ''' ReadOnly field, so it can only be assigned in a constructor or an initializer.
+    ''' </summary>
+    Public ReadOnly IsEnabled As Boolean
+
+End Class
+
+Partial Public Class PrinterGateway
+    Inherits GatewayBase
+
+    Private _printer As IDevicePrinter
+    Private _result As PaymentGatewayManager.PaymentData
+    Private _log As CapaUtil.ILog
+    Private _client As ClearOneClient
+    Private ReadOnly _printerRow As CapaDatos.DsImpresoras.ImpresorasRow
+    Private _disposedValue As Boolean
+
+End Class
+
+Partial Public Class TerminalGateway
+    Inherits GatewayBase
+
+    Private _printer As IDevicePrinter
+    Private _address As String
+    Private _terminalNumber As Integer ' numero de terminal
+    Private _result As PaymentGatewayManager.PaymentData
+    Private _gatewayType As PaymentGatewayManager.TipoPasarela
+    Private _log As CapaUtil.ILog
+
+    Private _posClient As EcopayPosClient
+    Private _isConnected As Boolean
+    Private _disposedValue As Boolean
+
+    ''' <summary>
+    ''' The values are explicit, so CType of a numeric code yields the matching member. An unlisted
+    ''' code still converts without error but matches no named member.
+    ''' </summary>
+    <Serializable()>
+    Private Enum enumErrorStatusTicket
+        ''' <summary>
+        ''' 0 is also the default value of the enum type, so a variable that was never set reads as
+        ''' Approved_Processed.
+        ''' </summary>
+        Approved_Processed = 0
+        SystemError = 909
+        SystemNotavailable = 912
+        InvalidMAC = 916
+        Invalidlocalterminaldatetime = 948
+        Offlineprocessinginterminal = 100
+        DeclinedExpiredcard = 101
+        Declined = 105
+        DeclinedPINlimitexceeded = 106
+        DeclinedIncorrectPIN = 117
+        DeclinedInvalidPINblock = 126
+        DeclinedInvalidcipheredcarddata = 127
+        DeclinedNotsupportedcard = 180
+        NotProcessed = 201
+    End Enum
+
+
+End Class

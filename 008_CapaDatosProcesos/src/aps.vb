@@ -1,0 +1,6 @@
+Partial Public Class PrinterGateway
+End Class
+
+Partial Public Class TerminalGateway
+
+End Class

@@ -1,0 +1,487 @@
+Imports CapaDatos
+Imports CapaUtil
+Imports System.Windows.Forms
+Imports CapaDatos.DsDocumentos
+Imports CapaDatos.DsReservas
+
+Public Class SalesSummary
+
+#Region "MODULO tvMesas"
+
+    Private _mesas As List(Of Taula)
+    Private _taburetes As List(Of Taburete)
+
+    Private ReadOnly _mesasSeleccionadas As List(Of Taula)
+
+    Private _importeTaburetesAbonadas As Decimal                       'Es el importe de cobro por taburetes de las mesas abonadas
+    Private _importeTotal As Decimal
+    Private _primeraVez As Boolean        ' la primera vez que pulsen en una mesa, si están las 2 condiciones del if se marcará la mesa con el Comensal_Extra.
+    Private _importeComensales As Decimal
+    Private _precioAcumuladores As Decimal         'precio de los aculadores de playa seleccionados
+
+    Private _reservas As ReservaXmesaDataTable
+    Private _fecha As Date
+    Private _cargando As Boolean
+    Private _deseleccionarConComanda As Boolean            'si una mesa tiene Comanda, se deseleccionará el chekbox.
+
+    Private _fechaHora As DateTime
+    Private _importeTaburetesNoAbonadas As Decimal                      'contiene el importe de cobro por taburetes de las mesas NO abonadas
+
+#End Region
+
+    Public ReadOnly Property CashTotal As Decimal
+    Public ReadOnly Property CardTotal As Decimal
+    Public ReadOnly Property VoucherTotal As Decimal
+
+    Public Structure SummaryRow
+        Public Number As Decimal
+        Public Terminal As Decimal
+        Public IsPaid As Boolean
+        Public IssueDate As DateTime
+        Public Amount As Decimal
+        Public IsVoided As Boolean
+        Public IsCredit As Boolean
+        Public CustomerCode As Decimal
+        Public Kind As RowKind
+        Public LineCount As Integer
+        Public Lines As DataTable
+    End Structure
+
+    Public Structure TaxBreakdown
+        Public FirstIndex As Integer
+        Public PageCount As Integer
+        Public Total As Decimal
+        Private _line As TaxLine
+
+        Public Structure TaxLine
+            Public UnitPrice As Decimal
+            Public [Date] As DateTime
+            Public Amount As Decimal
+            Public Description As String
+        End Structure
+    End Structure
+
+    Public Enum RowKind As Short
+        Standard = 0
+        Reduced = 1
+        Zero = 2
+    End Enum
+
+End Class
+
+Partial Public Class DeliveryNoteInvoicer
+
+    Private _cabeceras As Documentos_CabeceraDataTable
+    Private _bloqueos As Dictionary(Of Decimal, LockHolder)
+    Private _cobrosAlbaranes As DtCobrosAlbaranesDataTable
+
+    ''' <summary>
+    ''' Always returns an empty string; results come back through errores, numeroFactura and
+    ''' grabado. Most failures append to errores and move on to the next customer or sub-customer.
+    ''' </summary>
+    Private Function InvoiceDeliveryNotes(ByVal conCobro As Boolean, ByVal pagos As DocumentoVenta.PaymentSet, ByVal terminal As Decimal, ByVal fechaDesde As System.DateTime, ByVal fechaHasta As System.DateTime, ByVal agrupar As Boolean, ByRef errores As String, ByVal incluirTodos As Boolean, ByVal cabeceras As Documentos_CabeceraDataTable, ByRef numeroFactura As Decimal, ByRef grabado As Boolean, ByVal importeEntregado As Decimal, ByVal cambio As Decimal, ByVal enviarEmail As Boolean) As String
+
+        Dim TADAlbaranes As New zTableAdapter, rDoc As Documentos_CabeceraRow
+        Dim cliente As New CustomerMaintenance(True, False, False, False, False)
+        Dim tipos() As Decimal = Nothing, terminales() As Decimal = Nothing, fechas() As DateTime = Nothing
+        Dim estruct As New InvoiceContext(0)
+
+        estruct._printAfterSave = conCobro
+        estruct._terminalId = terminal
+        estruct._lastIndex = -1
+        estruct._includeAll = incluirTodos
+        estruct._sendEmail = enviarEmail
+
+        Dim porId_error As String = ""
+        estruct._series = aigx(estruct._terminalId, porId_error)
+        ' Without a series nothing is processed, and errores is replaced here rather than appended
+        ' to.
+        If estruct._series Is Nothing Then
+            errores = String.Format("NO EXISTE NINGUNA SERIE DE FACTURAS DE ALBARÁN PARA EL TERMINAL {0}", estruct._terminalId) & vbNewLine
+            Return ""
+        End If
+
+        ' The caller's table replaces the field, so later helpers and the filters here work on
+        ' this batch's rows.
+        _cabeceras = cabeceras
+
+        'aqui comprobamos si debemos agrupar por cliente y subcliente
+        Dim CodCliActual As Decimal = -1, LisSubclientes() As Decimal = Nothing, iIndiceSubCliAct As Integer = -1
+        ' An entry is added only when the code differs from the previous row's, so rows must come
+        ' grouped by Codigo_Cliente. A customer whose rows are split is listed, and invoiced, once
+        ' per run of rows.
+        For Each rDoc In _cabeceras
+            If rDoc.Codigo_Cliente <> CodCliActual Then
+                CodCliActual = rDoc.Codigo_Cliente
+                iIndiceSubCliAct = iIndiceSubCliAct + 1
+                If iIndiceSubCliAct = 0 Then
+                    ReDim LisSubclientes(0)
+                Else
+                    ReDim Preserve LisSubclientes(iIndiceSubCliAct)
+                End If
+                LisSubclientes(iIndiceSubCliAct) = CodCliActual
+            End If
+        Next rDoc
+
+        'cargamos los datos del cliente en un datatable para luego mandar el recalcular
+        Dim dtClientFinal As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+        Dim dtCabSubCli As New Documentos_CabeceraDataTable
+
+        Dim imp_prop As Decimal
+        Dim docActu As DocumentoVenta
+        Dim bInsert As Boolean = False
+
+        docActu = New DocumentoVenta(True, False, False, False, False, False, False, True)
+
+        ' With no rows, iIndiceSubCliAct stays -1 and the loop does not run. LisSubclientes is
+        ' then never read while Nothing, and the final pass still runs with _lastIndex at -1.
+        For i As Integer = 0 To iIndiceSubCliAct
+
+            bInsert = False
+            porId_error = ""
+
+            ' A customer that cannot be loaded is skipped, with its error appended.
+            cliente = aigx(LisSubclientes(i), _cabeceras, porId_error)
+
+            If cliente Is Nothing Then
+                errores = errores & porId_error
+                Continue For
+            End If
+
+            ' Customers with Emitir_Fra_Por_Empleado get one invoice per sub-customer instead of
+            ' one invoice for all their notes.
+            If cliente.aghr.Emitir_Fra_Por_Empleado Then bInsert = True
+
+            'Añadimos los emails en una colección para mandar facturas a los que se les 
+            'indique en el cliente
+            If estruct._sendEmail Then
+                ' Addresses are collected only when NoEnviar_Documentacion_Email is set and E_Mail
+                ' is not empty. A customer already in the dictionary is not parsed again, and one
+                ' whose text yields no addresses is left out.
+                If cliente.aghr.NoEnviar_Documentacion_Email AndAlso Not String.IsNullOrEmpty(cliente.aghr.E_Mail) Then
+                    If Not estruct._mailsByCustomer.ContainsKey(cliente.aghr.Codigo) Then
+                        Dim mailAdds As New Mail.MailAddressCollection
+                        mailAdds = MailAddressParser.bllx(cliente.aghr.E_Mail)
+                        If mailAdds.Count > 0 Then estruct._mailsByCustomer.Add(cliente.aghr.Codigo, mailAdds)
+                    End If
+                End If
+            End If
+
+            'Cargamos los documentos que pertenecen al cliente
+            dtClientFinal.Clear()
+
+            ' Sorting by SubCliente first keeps each sub-customer's notes together. The
+            ' distinct-code pass in the sub-customer branch relies on that order.
+            dtClientFinal = CType(CapaUtil.zDatos.CrearTablaEdicion(_cabeceras, "Codigo_Cliente = " & LisSubclientes(i), "SubCliente,Fecha,Terminal"), CapaDatos.DsDocumentos.Documentos_CabeceraDataTable)
+
+            porId_error = ""
+            ' A customer whose notes fail this check gets no invoice. The error is appended and
+            ' the next customer is taken.
+            If Not aigx(LisSubclientes(i), _cabeceras, dtClientFinal, porId_error) Then
+                errores = errores & porId_error
+                Continue For
+            End If
+
+            'cargamos en el datatable _cobrosAlbaranes los cobros de esos albaranes sin liquidar
+            _cobrosAlbaranes.Clear()
+            blgi(dtClientFinal)
+
+            ' The value from aigy becomes the Propina of this customer's invoice.
+            imp_prop = aigy(dtClientFinal)
+
+            ' One DocumentoVenta is reused for every invoice, and Nuevo resets it before each one
+            ' is built.
+            docActu.Nuevo()
+
+            If Not bInsert Then
+
+                'Flujo para añadir un albarán
+                docActu.gxo(dtClientFinal, LisSubclientes(i), fechaDesde, fechaHasta, estruct._series.Serie, agrupar, 0, "", estruct._terminalId)
+                docActu.gxn(_cobrosAlbaranes)
+
+                ' Zero leaves the totals untouched. Otherwise the amount is added on top of what
+                ' gxo set: a Total_Con_Propina of 50.00 with 3.50 becomes 53.50.
+                If imp_prop <> 0 Then
+                    docActu.guc.Propina = imp_prop
+                    docActu.guc.Total_Con_Propina += imp_prop
+                End If
+
+                ' _lastIndex starts at -1 and points at the last filled slot. The five arrays are
+                ' grown together, so one index addresses the same invoice in each. The first slot
+                ' uses a plain ReDim because the arrays start as Nothing.
+                estruct._lastIndex += 1
+                If estruct._lastIndex = 0 Then
+                    ReDim tipos(0), estruct._invoiceNumbers(0), terminales(0), estruct._seriesNames(0), fechas(0)
+                Else
+                    ReDim Preserve tipos(estruct._lastIndex), estruct._invoiceNumbers(estruct._lastIndex), terminales(estruct._lastIndex), estruct._seriesNames(estruct._lastIndex), fechas(estruct._lastIndex)
+                End If
+                tipos(estruct._lastIndex) = docActu.guc.Tipo
+                estruct._invoiceNumbers(estruct._lastIndex) = docActu.guc.Numero
+                terminales(estruct._lastIndex) = docActu.guc.Terminal
+                estruct._seriesNames(estruct._lastIndex) = docActu.guc.Serie
+                fechas(estruct._lastIndex) = docActu.guc.Fecha
+
+                ' Delivered amount, change and the header fields are set only when charging.
+                ' Because of the Exit For below, only the first note in sort order supplies the
+                ' header fields.
+                If estruct._printAfterSave Then
+
+                    docActu.guc.Importe_Entregado = importeEntregado
+                    docActu.guc.Cambio = cambio
+
+                    For Each rBit As Documentos_CabeceraRow In dtClientFinal
+                        docActu.guc.Turno = rBit.Turno
+                        docActu.guc.Mesa = rBit.Mesa
+                        docActu.guc.Salon = rBit.Salon
+                        docActu.guc.Empleado_Apertura = rBit.Empleado_Apertura
+                        docActu.guc.Empleado_Cierre = rBit.Empleado_Cierre
+                        docActu.guc.Origen_Comanda = rBit.Origen_Comanda
+                        docActu.guc.Hora_Apertura = rBit.Hora_Apertura
+                        docActu.guc.Hora_Cierre = rBit.Hora_Cierre
+                        docActu.guc.Comensales = rBit.Comensales
+                        docActu.guc.Num_Comanda_Cocina = rBit.Num_Comanda_Cocina
+                        docActu.guc.Numero_Articulos = rBit.Numero_Articulos
+                        docActu.guc.SuTurno = rBit.SuTurno
+                        docActu.guc.NumImpresiones_Comprobante = rBit.NumImpresiones_Comprobante
+                        docActu.guc.CodigoRecever = rBit.CodigoRecever
+                        docActu.guc.IdWeblink = rBit.IdWeblink
+
+                        docActu.guc.IdMarketplace = rBit.IdMarketplace
+                        docActu.guc.Market = rBit.Market
+                        docActu.guc.MarketName = rBit.MarketName
+
+                        docActu.guc.Comanda_Weblink = rBit.Comanda_Weblink
+                        docActu.guc.QrRecever = rBit.QrRecever
+                        docActu.guc.CodigoInformativo = rBit.CodigoInformativo
+
+                        docActu.guc.LoyaltyClientId = rBit.LoyaltyClientId
+                        docActu.guc.LoyaltyDiscountsIds = rBit.LoyaltyDiscountsIds
+
+                        docActu.guc.VendedorNIF = rBit.VendedorNIF
+
+                        Exit For
+                    Next
+                End If
+
+                ' The recalculation must come before the save. If it fails, nothing is saved for
+                ' this customer and it is skipped.
+                Dim Error_Recalculo As String = AppSettings.vkq(docActu, Nothing)
+
+                If Error_Recalculo <> "" Then
+                    errores = errores & Error_Recalculo & vbNewLine
+                    Continue For
+                End If
+
+                ' grabado turns true on the first saved invoice and never goes back to false, so
+                ' the caller sees true even if later customers fail.
+                docActu.Grabar(False, True, True, True) : grabado = True
+                TADAlbaranes.Update(dtClientFinal)
+
+                cliente.Grabar(False, True, True, True)
+                docActu.gwp()
+
+                Dim mensError As String = ""
+                ' A failed registration is shown and recorded, but the invoice stays saved and
+                ' processing goes on.
+                If Not FiscalRegistry.vri(docActu.guc.Serie, docActu.guc.Numero, mensError, True) Then
+                    CapaUtil.zInterCU.MessageBoxOk(mensError, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                    errores = errores & mensError
+                End If
+
+                If estruct._printAfterSave Then
+                    ' With several customers, numeroFactura ends up holding the number of the last
+                    ' invoice processed.
+                    numeroFactura = estruct._invoiceNumbers(estruct._lastIndex)
+                    ' Payments are applied only when charging and the payment set has entries.
+                    If pagos.gzs.Count > 0 Then
+                        docActu.guv(pagos)
+                        grabado = True
+                        'hay que grabar el documento para que grabenp los pagos
+                        Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.guc.Serie, docActu.guc.Numero_Documento, pagos, docActu.guc.Codigo_Cliente, docActu.guc.Numero, docActu.guc.Empleado_Cierre)
+                        If ErrorUp <> "" Then
+                            docActu.gvd()
+                            CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                            errores = ErrorUp
+                        End If
+                    End If
+                End If
+
+                Dim Error_Puntos As String = ""
+                docActu.guc.Puntos_Acumulados = aigx(cliente.aghr.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, Error_Puntos)
+                If Error_Puntos <> "" Then errores = errores & Error_Puntos
+
+                CustomerMaintenance.agna(docActu.guc.Codigo_Cliente, "")
+
+            Else
+                'lo recorremos para obtener los subclientes que contiene el mismo cliente
+
+                Dim codSubAct As Decimal = -1, iIndiceSubAct As Integer = -1
+                Dim regSub As Documentos_CabeceraRow
+                Dim aSubClientes() As Decimal = Nothing
+                Dim AsNomSubClientes() As String = Nothing
+                ' This uses the same consecutive-change rule as the customer list. The name kept
+                ' for each sub-customer comes from its first note.
+                For Each regSub In dtClientFinal
+                    If regSub.SubCliente <> codSubAct Then
+                        codSubAct = regSub.SubCliente
+                        iIndiceSubAct = iIndiceSubAct + 1
+                        If iIndiceSubAct = 0 Then
+                            ReDim aSubClientes(0), AsNomSubClientes(0)
+                        Else
+                            ReDim Preserve aSubClientes(iIndiceSubAct), AsNomSubClientes(iIndiceSubAct)
+                        End If
+                        aSubClientes(iIndiceSubAct) = codSubAct
+                        AsNomSubClientes(iIndiceSubAct) = regSub.Nombre_SubCliente
+                    End If
+                Next
+
+                For xcont As Integer = 0 To iIndiceSubAct
+                    'cargamos la cabecera de un subcliente
+                    dtCabSubCli.Clear()
+                    docActu.Nuevo()
+                    ' The notes of this sub-customer reach gxo in Fecha,Terminal order.
+                    dtCabSubCli = CType(CapaUtil.zDatos.CrearTablaEdicion(dtClientFinal, "SubCliente = " & aSubClientes(xcont), "Fecha,Terminal"), Documentos_CabeceraDataTable)
+
+                    'cargamos en el datatable _cobrosAlbaranes los cobros de esos albaranes sin liquidar
+                    _cobrosAlbaranes.Clear()
+                    blgi(dtCabSubCli)
+
+                    imp_prop = aigy(dtCabSubCli)
+
+                    docActu.gxo(dtCabSubCli, LisSubclientes(i), fechaDesde, fechaHasta, estruct._series.Serie, agrupar, aSubClientes(xcont), AsNomSubClientes(xcont), estruct._terminalId)
+                    docActu.gxn(_cobrosAlbaranes)
+
+                    If imp_prop <> 0 Then
+                        docActu.guc.Propina = imp_prop
+                        docActu.guc.Total_Con_Propina += imp_prop
+                    End If
+
+                    'cada ticket que se genera, lo preparamos tambien para grabar la factura si fuera el caso
+                    estruct._lastIndex += 1
+                    If estruct._lastIndex = 0 Then
+                        ReDim tipos(0), estruct._invoiceNumbers(0), terminales(0), estruct._seriesNames(0), fechas(0)
+                    Else
+                        ReDim Preserve tipos(estruct._lastIndex), estruct._invoiceNumbers(estruct._lastIndex), terminales(estruct._lastIndex), estruct._seriesNames(estruct._lastIndex), fechas(estruct._lastIndex)
+                    End If
+
+                    tipos(estruct._lastIndex) = docActu.guc.Tipo
+                    estruct._invoiceNumbers(estruct._lastIndex) = docActu.guc.Numero
+                    terminales(estruct._lastIndex) = docActu.guc.Terminal
+                    estruct._seriesNames(estruct._lastIndex) = docActu.guc.Serie
+                    fechas(estruct._lastIndex) = docActu.guc.Fecha
+
+                    If estruct._printAfterSave Then
+
+                        docActu.guc.Importe_Entregado = importeEntregado
+                        docActu.guc.Cambio = cambio
+
+                        For Each rBit As Documentos_CabeceraRow In dtClientFinal
+                            docActu.guc.Turno = rBit.Turno
+                            docActu.guc.Mesa = rBit.Mesa
+                            docActu.guc.Salon = rBit.Salon
+                            docActu.guc.Empleado_Apertura = rBit.Empleado_Apertura
+                            docActu.guc.Empleado_Cierre = rBit.Empleado_Cierre
+                            docActu.guc.Origen_Comanda = rBit.Origen_Comanda
+                            docActu.guc.Hora_Apertura = rBit.Hora_Apertura
+                            docActu.guc.Hora_Cierre = rBit.Hora_Cierre
+                            docActu.guc.Comensales = rBit.Comensales
+                            docActu.guc.Num_Comanda_Cocina = rBit.Num_Comanda_Cocina
+                            docActu.guc.Numero_Articulos = rBit.Numero_Articulos
+                            docActu.guc.SuTurno = rBit.SuTurno
+                            docActu.guc.NumImpresiones_Comprobante = rBit.NumImpresiones_Comprobante
+                            docActu.guc.CodigoRecever = rBit.CodigoRecever
+                            docActu.guc.IdWeblink = rBit.IdWeblink
+
+                            docActu.guc.IdMarketplace = rBit.IdMarketplace
+                            docActu.guc.Market = rBit.Market
+                            docActu.guc.MarketName = rBit.MarketName
+
+                            docActu.guc.Comanda_Weblink = rBit.Comanda_Weblink
+                            docActu.guc.QrRecever = rBit.QrRecever
+                            docActu.guc.CodigoInformativo = rBit.CodigoInformativo
+
+                            docActu.guc.LoyaltyClientId = rBit.LoyaltyClientId
+                            docActu.guc.LoyaltyDiscountsIds = rBit.LoyaltyDiscountsIds
+
+                            docActu.guc.VendedorNIF = rBit.VendedorNIF
+
+                            Exit For
+                        Next
+                    End If
+
+                    Dim error_calculo As String = AppSettings.vkq(docActu, Nothing)
+                    If error_calculo <> "" Then
+                        ' Continue For here continues the sub-customer loop, so a failed
+                        ' recalculation skips only this sub-customer's invoice. The other
+                        ' sub-customers of the same customer are still invoiced.
+                        errores = errores & error_calculo & vbNewLine : Continue For
+                    End If
+
+                    docActu.Grabar(False, True, True, True) : grabado = True
+                    TADAlbaranes.Update(dtCabSubCli)
+
+                    Dim MensError As String = ""
+
+                    If Not FiscalRegistry.vri(docActu.guc.Serie, docActu.guc.Numero, MensError, True) Then
+                        CapaUtil.zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                        errores = errores & MensError
+                    End If
+
+                    Dim errorPtos As String = ""
+                    docActu.guc.Puntos_Acumulados = aigx(cliente.aghr.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, errorPtos)
+                    If errorPtos <> "" Then errores = errores & errorPtos
+
+                    If estruct._printAfterSave Then
+                        numeroFactura = estruct._invoiceNumbers(estruct._lastIndex)
+                        If pagos.gzs.Count > 0 Then
+                            docActu.guv(pagos)
+                            grabado = True
+                            'hay que grabar el documento para que grabe los pagos
+
+                            Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.guc.Serie, docActu.guc.Numero_Documento, pagos, docActu.guc.Codigo_Cliente, docActu.guc.Numero, docActu.guc.Empleado_Cierre)
+                            If ErrorUp <> "" Then
+                                docActu.gvd()
+                                CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                                errores = ErrorUp
+                            End If
+                        End If
+                    End If
+                Next
+
+                ' In this branch the customer is saved, and gwp called, once after all its
+                ' sub-customer invoices rather than once per invoice.
+                cliente.Grabar(False, True, True, True)
+                docActu.gwp()
+
+                CustomerMaintenance.agna(docActu.guc.Codigo_Cliente, "")
+
+            End If
+        Next 'Next de lista de clientes
+
+        'ahora recorremos los albaranes a facturar
+        Dim errorFac As String = aigx(estruct)
+        If errorFac <> "" Then errores = errores & errorFac
+
+        Return ""
+
+    End Function
+
+
+    Partial Private Structure InvoiceContext
+
+        Public _includeAll As Boolean
+        Public _sendEmail As Boolean
+
+        Public _terminalId As Decimal
+        Public _series As DsSeriesTpv.SeriesTpvRow
+
+        Public _printAfterSave As Boolean
+        Public _lastIndex As Integer
+        Public _seriesNames() As String
+        Public _invoiceNumbers() As Decimal
+        Public _mailsByCustomer As Dictionary(Of Decimal, Mail.MailAddressCollection)
+
+    End Structure
+
+
+End Class

@@ -1,0 +1,17 @@
+''' <summary>
+''' Contract for each payment gateway ixverention: its type, refund requests, receipt print types,
+''' logger, activation data and printer info values.
+''' </summary>
+Public Interface IPaymentGateway
+  ReadOnly Property PaymentType() As Handys.ProtoInfoActivacionPasarelaEnAndroid.enumTipoPasarelaEnAndroid
+  ''' <summary>
+  ''' The refunded amount and the receipt's full amount are separate arguments, so a refund can be
+  ''' smaller than the receipt.
+  ''' </summary>
+  Function BuildRefundRequest(ByVal ImporteDevuelto As Decimal, ByVal CodigoTrabajadorPedirDevolucion As String, ByVal NumRecibo As String, ByVal ImporteRecibo As Decimal) As Handys.ProtoGetTransaccionDevolucionPasarelaEnAndroid
+  ReadOnly Property ReceiptPrintType() As CapaDatosProcesos.PasarelasPago.Impresion.TipoImpresionUnReciboEnVenta
+  ReadOnly Property SaleReceiptPrintType() As CapaDatosProcesos.PasarelasPago.Impresion.TipoImpresionUnReciboEnVenta
+  ReadOnly Property Logger() As CapaUtil.ILog
+  ReadOnly Property ActivationInfo() As Handys.ProtoInfoActivacionPasarelaEnAndroid
+  ReadOnly Property PrinterInfoValues() As Dictionary(Of Perifericos.PrinterObserverInfo.InfoPrintKeys, String)
+End Interface

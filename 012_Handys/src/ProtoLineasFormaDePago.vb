@@ -1,0 +1,16 @@
+Imports Handys.ProtoLineasPago
+Imports ProtoBuf
+
+''' <summary>
+''' Holds the same line type as ProtoLineasPago, imported so it can be named directly.
+''' </summary>
+<Serializable()>
+<ProtoContract()>
+Public Class ProtoLineasFormaDePago
+
+
+    <ProtoMember(1, IsRequired:=True, Name:="lineas")>
+    Public Property Lineas As List(Of ProtoLineaPago)
+
+
+End Class

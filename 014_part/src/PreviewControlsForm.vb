@@ -1,0 +1,4 @@
+Public Partial Class PreviewControlsForm
+    Inherits AboutForm
+
+End Class

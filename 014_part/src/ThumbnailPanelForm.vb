@@ -1,0 +1,7 @@
+Imports System.Windows.Forms
+Imports CapaUtil
+
+Public Partial Class ThumbnailPanelForm
+    Inherits FormBaseVisualConPie
+
+End Class

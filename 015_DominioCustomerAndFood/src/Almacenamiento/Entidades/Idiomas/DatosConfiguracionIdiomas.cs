@@ -1,0 +1,11 @@
+using System;
+
+namespace DominioCustomerAndFood.Almacenamiento.Entidades.Idiomas
+{
+    [Serializable()]
+    public class DatosConfiguracionIdiomas
+    {
+        public Boolean VerListaDeIdiomasEnCliente { get; set; }
+        public Boolean VerBanderasEnLosIdiomasDelCliente { get; set; }
+    }
+}

@@ -1,0 +1,15 @@
+using System;
+
+namespace DominioCustomerAndFood.Almacenamiento.Entidades.PasarelaDePago
+{
+    [Serializable()]
+    public class DatosConfiguracionPasarelaPago
+    {
+        public Boolean PagoEnCajaActivado { get; set; }
+        public Boolean PagoConPasarelaActivado { get; set; }
+        public String CodigoFormaDePagoEnCaja { get; set; }
+        public String NombreFormaDePagoEnCaja { get; set; }
+        public Int64 IdFormaPagoTpvBDP { get; set; }
+
+    }
+}

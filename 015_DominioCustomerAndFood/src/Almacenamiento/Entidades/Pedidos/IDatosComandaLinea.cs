@@ -1,0 +1,7 @@
+namespace DominioCustomerAndFood.Almacenamiento.Entidades.Pedidos
+{
+    public interface IDatosComandaLinea
+    {
+        EnumEstadoLineaComanda Estado { get; set; }
+    }
+}

@@ -1,0 +1,72 @@
+Imports CapaUtil
+
+Partial Class DeliveryNoteForm
+    Inherits CapaUtil.zFormBase
+
+    Friend WithEvents NetTotalLabel As TellaNoLabelFormat
+    Friend WithEvents Referencia As TellaNoEditorTexto
+    Friend WithEvents Num_Bultos As TellaNoEditorNumerico
+    Friend WithEvents Forma_Envio As TellaNoEditorTexto
+    Friend WithEvents GrossTotalLabel As TellaNoLabelFormat
+    Friend WithEvents Total_Punto_VerdeLabel As Label
+    Friend WithEvents ArticleBindingSource As BindingSource
+    Friend WithEvents FirstRecordButton As ToolStripButton
+    Friend WithEvents PreviousRecordButton As ToolStripButton
+    Friend WithEvents PrintDialogControl As PrintDialog
+    Friend WithEvents Albaran_NO_Valorado As TellaNoEditorCheck
+    Friend WithEvents NextRecordButton As ToolStripButton
+    Friend WithEvents Aceptar_Credito_Superado As TellaNoEditorCheck
+    Friend WithEvents LastRecordButton As ToolStripButton
+    Friend WithEvents SearchButton As ToolStripButton
+    Friend WithEvents GroupBox2 As GroupBox
+    Friend WithEvents Total_Beneficio_PMC As TellaNoLabelFormat
+    Friend WithEvents Total_Beneficio_UPC As TellaNoLabelFormat
+    Friend WithEvents SaveButton As ToolStripButton
+    Friend WithEvents ClientNameLabel As TellaNoLabelAsociado
+    Friend WithEvents Serie_Factura As TellaNoLabelAsociado
+    Friend WithEvents Numero_Factura As TellaNoLabelAsociado
+    Friend WithEvents StatusLabel As Label
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Fra_Rectidicada_Serie As TellaNoLabelAsociado
+    Friend WithEvents Fra_Rectificada_Importe As TellaNoLabelFormat
+    Friend WithEvents Fra_Rectificada_Fecha As TellaNoLabelFormat
+    Friend WithEvents Fra_Rectificada_Concepto3 As TellaNoEditorTexto
+    Friend WithEvents Fra_Rectificada_Concepto2 As TellaNoEditorTexto
+    Friend WithEvents Fra_Rectificada_Concepto1 As TellaNoEditorTexto
+    Friend WithEvents ConfirmButton As TellaNoBotonClick
+    Friend WithEvents Fra_Rectificada_NumFactura As TellaNoLabelFormat
+    Friend WithEvents Label8 As Label
+    Friend WithEvents TotalLabel As Label
+    Friend WithEvents DescriptionLabel As Label
+    Friend WithEvents Label3 As Label
+    Friend WithEvents CancelButton As ToolStripButton
+    Friend WithEvents OptionsDropDown As ToolStripDropDownButton
+    Friend WithEvents ExportMenuItem As ToolStripMenuItem
+    Friend WithEvents ImportMenuItem As ToolStripMenuItem
+    Friend WithEvents PrintMenuItem As ToolStripMenuItem
+    Friend WithEvents E_Mail As TellaNoLabelAsociado
+    Friend WithEvents Fax As TellaNoLabelAsociado
+    Friend WithEvents TelefonoMovil As TellaNoLabelAsociado
+    Friend WithEvents Telefono2 As TellaNoLabelAsociado
+    Friend WithEvents Telefono1 As TellaNoLabelAsociado
+    Friend WithEvents Telefono1_Delegacion As TellaNoLabelAsociado
+    Friend WithEvents Fax_Delegacion As TellaNoLabelAsociado
+    Friend WithEvents TelefonoMovil_Delegacion As TellaNoLabelAsociado
+    Friend WithEvents Telefono2_Delegacion As TellaNoLabelAsociado
+    Friend WithEvents PrintPreviewButton As ToolStripButton
+    Friend WithEvents ExportButton As ToolStripButton
+    Friend WithEvents CancelActionButton As TellaNoBotonClick
+    Friend WithEvents RefreshButton As ToolStripButton
+    Friend WithEvents CustomerSearchButton As TellaNoBotonBuscador
+    Friend WithEvents ProductSearchButton As TellaNoBotonBuscador
+    Friend WithEvents ViewMenuItem As ToolStripMenuItem
+    Friend WithEvents HelpButton As ToolStripButton
+    Friend WithEvents CloseButton As ToolStripButton
+    Friend WithEvents Representante As TellaNoEditorNumerico
+    Friend WithEvents Almacen As TellaNoEditorNumerico
+    Friend WithEvents Forma_Pago As TellaNoEditorNumerico
+    Friend WithEvents Tarifa_Venta As TellaNoEditorNumerico
+    Friend WithEvents BuscarTarifa As TellaNoBotonBuscador
+    Friend WithEvents Agencia_Transporte As TellaNoEditorNumerico
+    Friend WithEvents ReportButton As ToolStripButton
+End Class

@@ -1,0 +1,97 @@
+Partial Class DeliveryNoteForm2
+    Inherits CapaUtil.zFormBase
+
+#Region " Código generado por el Diseñador de Windows Forms "
+
+    Friend WithEvents Importe_Dto_ProntoPago As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Porcen_Dto_ProntoPago As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Importe_Financiacion As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Porcen_Financiacion As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Total_Base_Antes_Dto As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Bindings As System.Windows.Forms.BindingSource
+    Friend WithEvents Nif_Cliente As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents SaveButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Fra_Rectificada_Importe As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Fra_Rectificada_Fecha As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Fra_Rectificada_NumFactura As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Fra_Rectidicada_Serie As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Fra_Rectificada_Concepto3 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Fra_Rectificada_Concepto2 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Fra_Rectificada_Concepto1 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents UltraTabPageControl7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents EMail_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Provincia_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Poblacion_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents CP_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Direccion2_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Direccion1_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Nombre_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Delegacion As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents DelegacionLabel2 As System.Windows.Forms.Label
+    Friend WithEvents FiscalLabel As System.Windows.Forms.Label
+    Friend WithEvents CloseButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents MoreOptionsButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ActionMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ViewMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HelpMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Telefono1 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents E_Mail As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Fax As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents TelefonoMovil As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Telefono2 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Telefono1_Envio As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Fax_Envio As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents TelefonoMovil_Envio As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Telefono2_Envio As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Telefono1_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Fax_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents TelefonoMovil_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Telefono2_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents ClienteLabel As System.Windows.Forms.Label
+    Friend WithEvents Codigo_ClienteLabel As System.Windows.Forms.Label
+    Friend WithEvents Fecha_AlbaranLabel As System.Windows.Forms.Label
+    Friend WithEvents Num_AlbaranLabel As System.Windows.Forms.Label
+    Friend WithEvents NifClienteLabel As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents NombreLabel As System.Windows.Forms.Label
+    Friend WithEvents DireccionLabel As System.Windows.Forms.Label
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents PoblacionLabel As System.Windows.Forms.Label
+    Friend WithEvents ProvinciaLabel As System.Windows.Forms.Label
+    Friend WithEvents Label22 As System.Windows.Forms.Label
+    Friend WithEvents E_MailLabel As System.Windows.Forms.Label
+    Friend WithEvents TelefonoLabel As System.Windows.Forms.Label
+    Friend WithEvents FaxLabel As System.Windows.Forms.Label
+    Friend WithEvents MovilLabel As System.Windows.Forms.Label
+    Friend WithEvents ContactEmailLabel As System.Windows.Forms.Label
+    Friend WithEvents ImporteLabel As System.Windows.Forms.Label
+    Friend WithEvents FechaLabel As System.Windows.Forms.Label
+    Friend WithEvents NumeroLabel As System.Windows.Forms.Label
+    Friend WithEvents Label13 As System.Windows.Forms.Label
+    Friend WithEvents Label12 As System.Windows.Forms.Label
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Porcen_Reten_ComercialLabel As System.Windows.Forms.Label
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents Porcen_Reten_FiscalLabel As System.Windows.Forms.Label
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Total_Base_Antes_DtoLabel As System.Windows.Forms.Label
+    Friend WithEvents Base_FinanciacionLabel As System.Windows.Forms.Label
+    Friend WithEvents FinanciacionAmountLabel As System.Windows.Forms.Label
+    Friend WithEvents DescuentoLabel As System.Windows.Forms.Label
+    Friend WithEvents TotalLabel As System.Windows.Forms.Label
+    Friend WithEvents Total_A_LiquidarLabel As System.Windows.Forms.Label
+    Friend WithEvents Cobros_Total_PendienteLabel As System.Windows.Forms.Label
+    Friend WithEvents Cobros_Total_PagadoLabel As System.Windows.Forms.Label
+    Friend WithEvents Fra_Rectificada_Concepto3Label As System.Windows.Forms.Label
+    Friend WithEvents Fra_Rectificada_Concepto2Label As System.Windows.Forms.Label
+#End Region
+
+End Class

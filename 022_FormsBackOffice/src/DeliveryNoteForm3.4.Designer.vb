@@ -1,0 +1,60 @@
+Partial Class DeliveryNoteForm3
+    Inherits CapaUtil.zFormBase
+
+    Friend WithEvents LabelFormatOne As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents LabelFormatTwo As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents LabelFormatThree As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents DeliveryNoteBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PrintDialogControl As PrintDialog
+    Friend WithEvents SearchButton As ToolStripButton
+    Friend WithEvents Importe_Pendiente_Servir As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents FirstRecordButton As ToolStripButton
+    Friend WithEvents PreviousRecordButton As ToolStripButton
+    Friend WithEvents NextRecordButton As ToolStripButton
+    Friend WithEvents LastRecordButton As ToolStripButton
+    Friend WithEvents AssociatedLabelOne As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents SaveButton As ToolStripButton
+    Friend WithEvents Estado_Pedido As CapaUtil.TellaNoEditorOption
+    Friend WithEvents PrintButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PrintDropDownButton As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents PrintMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SendMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReferenceValueLabel As System.Windows.Forms.Label
+    Friend WithEvents E_Mail As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Fax_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents TelefonoMovil_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Telefono2_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Telefono1_Delegacion As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents CloseButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents CustomerCodeValueLabel As System.Windows.Forms.Label
+    Friend WithEvents Codigo_ClienteLabel As System.Windows.Forms.Label
+    Friend WithEvents Fecha_AlbaranLabel As System.Windows.Forms.Label
+    Friend WithEvents Num_AlbaranLabel As System.Windows.Forms.Label
+    Friend WithEvents DeliveryNoteDateValueLabel As System.Windows.Forms.Label
+    Friend WithEvents RepresentativeValueLabel As System.Windows.Forms.Label
+    Friend WithEvents DeliveryNoteNumberValueLabel As System.Windows.Forms.Label
+    Friend WithEvents DelegationValueLabel As System.Windows.Forms.Label
+    Friend WithEvents NotesValueLabel As System.Windows.Forms.Label
+    Friend WithEvents ShippingMethodValueLabel As System.Windows.Forms.Label
+    Friend WithEvents PackageCountValueLabel As System.Windows.Forms.Label
+    Friend WithEvents PendingServiceValueLabel As System.Windows.Forms.Label
+    Friend WithEvents CarrierValueLabel As System.Windows.Forms.Label
+    Friend WithEvents Notas_Albaran1Label As System.Windows.Forms.Label
+    Friend WithEvents NotesLabelTwo As System.Windows.Forms.Label
+    Friend WithEvents Num_BultosLabel As System.Windows.Forms.Label
+    Friend WithEvents Forma_EnvioLabel As System.Windows.Forms.Label
+    Friend WithEvents Importe_Pendiente_ServirLabel As System.Windows.Forms.Label
+    Friend WithEvents PendingServiceLabel As System.Windows.Forms.Label
+    Friend WithEvents RefreshButton As System.Windows.Forms.ToolStripButton
+    Private WithEvents TotalProfitPmcLabelBase As System.Windows.Forms.Label
+    Private WithEvents Total_Beneficio_PMCLabel As System.Windows.Forms.Label
+    Private WithEvents Total_Beneficio_UPCLabel As System.Windows.Forms.Label
+    Friend WithEvents Total_Beneficio_PMC As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents Total_Beneficio_UPC As CapaUtil.TellaNoLabelFormat
+    Friend WithEvents ExportButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Tarifa_Venta As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Forma_Pago As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Agencia_Transporte As CapaUtil.TellaNoEditorNumerico
+
+End Class

@@ -1,0 +1,5 @@
+Imports CapaUtil
+
+Partial Public Class PedidosProgramadosForm
+    Inherits zFormBase
+End Class

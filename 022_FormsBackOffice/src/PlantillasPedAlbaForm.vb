@@ -1,0 +1,4 @@
+Partial Public Class PlantillasPedAlbaForm
+    Inherits CapaUtil.zFormBase
+
+End Class

@@ -1,0 +1,7 @@
+namespace GALVONIA.WelraNor.Special.Interop.CommonObject
+{
+    public interface IClassicClient : IClient
+    {
+        void Received(ClassicTelegram telegram);
+    }
+}

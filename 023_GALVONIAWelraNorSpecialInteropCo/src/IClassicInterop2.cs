@@ -1,0 +1,7 @@
+namespace GALVONIA.WelraNor.Special.Interop.CommonObject
+{
+    public interface IClassicInterop2 : IClassicInterop, IConnectibleInterop
+    {
+        void Open(ClassicConnectParams connectParams);
+    }
+}

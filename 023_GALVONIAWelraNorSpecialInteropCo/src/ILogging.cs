@@ -1,0 +1,7 @@
+namespace GALVONIA.WelraNor.Special.Interop.CommonObject
+{
+    public interface ILogging
+    {
+        void Log(string message, LogTarget logTarget);
+    }
+}

@@ -1,0 +1,9 @@
+namespace GALVONIA.WelraNor.Special.Interop.CommonObject
+{
+    public enum LogTarget
+    {
+        CCW,
+        OCX,
+        WelraNor,
+    }
+}

@@ -1,0 +1,74 @@
+Imports System.Threading
+Imports CapaUtil
+Imports Infragistics.Win
+Imports Perifericos
+Imports System.Timers
+Imports CapaDatos
+
+Partial Public Class FormTimerController
+    Implements IDisposable
+
+    Public Const TimerPeriod As Integer = 28
+
+#Region "UI"
+    Private ownerForm As Form
+    ''' <summary>
+    ''' IsActive stays true while the timer is running, paused or pending, and turns false only when
+    ''' all three flags are clear.
+    ''' </summary>
+    Public ReadOnly Property IsActive As Boolean
+        Get
+            Return isRunning OrElse isPaused OrElse isPending
+        End Get
+    End Property
+
+#End Region
+
+    Private WithEvents refreshTimer As System.Windows.Forms.Timer
+    Private isRunning As Boolean
+    Private isPaused As Boolean
+    Private isPending As Boolean
+
+End Class
+
+Partial Public Class TimeoutMonitor
+    Implements IDisposable
+
+    Private elapsedSeconds As Decimal
+
+    Private isCounting As Boolean
+
+    Private languageCode As String
+
+    Private state As MonitorState
+
+    ''' <summary>
+    ''' Idle is explicitly 0, which is also the default value of an unassigned MonitorState field
+    ''' such as state.
+    ''' </summary>
+    Public Enum MonitorState
+        Idle = 0
+        Starting = 1
+        Running = 2
+        Stopped = 3
+    End Enum
+    Private isWarningShown As Boolean
+
+    Private isClosingNotified As Boolean
+
+    Private remainingTime As TimeSpan
+
+
+    Private WithEvents countdownTimer As Timers.Timer
+
+    Private connectionWarningVisible As Boolean
+
+    Private connectionWarningShownToday As Boolean
+
+    Private terminal As VendingTerminal
+
+    Private warningText As String
+    Private isDisposed As Boolean
+
+
+End Class

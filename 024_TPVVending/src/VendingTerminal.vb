@@ -1,0 +1,349 @@
+Imports CapaUtil.ModuloFormatos
+Imports CapaDatos
+Imports CapaUtil
+
+
+Partial Public Class VendingTerminal
+    Implements IDisposable
+
+
+#Region " Variables de entorno "
+    '----------------------------------------------------------------
+    'Variables de entorno
+    '----------------------------------------------------------------
+    Private ConfigVending As DsConfig_Vending.Config_VendingRow
+    Private dtFondoPantalla As DsConfig_Vending.Config_Vending_FondoPantallaDataTable
+    Private MargenTicketNumericoPlus As Decimal
+    Private dicPerfiles As Dictionary(Of Decimal, VendingProfileLoader)
+    Private TpvTicket As CapaUtil.zClsImpresion
+    Private TpvTicketCobro As CapaUtil.zClsImpresion
+    Private terminal As DsParametrosTpv.ParametrosDelTerminalRow
+    Protected _printerConfig As zClsImpresion.ConfiguracionImpresora
+    Private ReadOnly terminalActual As Decimal
+    Private _cestaTactil As PaymentRoute
+    Private loginOApertura As TimeoutMonitor
+    Private TipoVendETpv As DsSeriesTpv.SeriesTpvRow
+    Private Property TickCambioImagen As Integer
+    Private Property ModosTrabajoTabla As DsConfig_Vending.ModosTrabajoDataTable
+    Private Property rModoApertura As DsConfig_Vending.ModosTrabajoRow
+    Private Property perfil As VendingProfileLoader
+    Public ReadOnly Layout As LayoutMap
+    Public Const MaxTransitionTime As Integer = 10
+    Public Const DefaultTimeoutSeconds As Integer = 30
+    Private Property ControladorTemporizador As FormTimerController
+    Private mBloqueado As Boolean
+
+#End Region
+
+#Region " Inicializaciones "
+    '----------------------------------------------------------------
+    'Carga los datos iniciales de la clase AppConfig
+    '----------------------------------------------------------------
+    Public Function LoadTerminalSetup() As String
+        ' Returns an empty string on success, otherwise an error message; the caller must check it
+        ' because nothing here throws for missing setup.
+        Dim daConf As New zTableAdapter
+        Dim dtConf As New DsConfig_Vending.Config_VendingDataTable
+        daConf.Fill(dtConf, "*", "Config_Vending", String.Format("Terminal = {0}", Me.terminalActual), "", False, True, "")
+
+        ' Without a configuration row nothing else can load, so this stops before any other object
+        ' is created.
+        If dtConf.Count = 0 Then
+            Return String.Format("Error 5:Configuración no válida para el terminal {0}", Me.terminalActual)
+        End If
+        ConfigVending = dtConf(0)
+
+        'Carga las imágenes del fondo de pantalla
+        daConf = New zTableAdapter
+        dtFondoPantalla = New DsConfig_Vending.Config_Vending_FondoPantallaDataTable
+        ' An empty background table is not an error here; the terminal still starts.
+        daConf.Fill(dtFondoPantalla, "*", "Config_Vending_FondoPantalla", String.Format("Terminal = {0}", Me.terminalActual), "", False, True, "")
+
+        'Cargar los datos en variables
+        TPVVending.ClsEstiloVending.CargarDatos(ConfigVending)
+
+        'Oculto el cursor
+        If Not ConfigVending.Mostrar_Puntero Then System.Windows.Forms.Cursor.Hide()
+
+        'Miramos si queremos o no que haya transición de imágenes:
+        If ConfigVending.TiempoTransicion > 0 Then
+            ' TiempoTransicion is divided by 10 and clamped to 1..10. For example, 35 gives 3, 5
+            ' gives 0 and is raised to 1, and 250 gives 25 and is cut to 10. Zero or negative
+            ' values turn the transition off.
+            TickCambioImagen = Math.Min(Math.Max(CInt(ConfigVending.TiempoTransicion) \ 10, 1), 10)
+        Else
+            TickCambioImagen = 0
+        End If
+
+        loginOApertura = New TimeoutMonitor(Date.Today, Me.terminalActual, Me)
+        ' Any non-empty message from the monitor aborts the load and is passed back as the error.
+        If loginOApertura.MensajeError().Length > 0 Then
+            Return loginOApertura.MensajeError()
+        End If
+
+        Dim idMaquinaTPV = loginOApertura.IdMaquinaTpv()
+        Dim _idCursoTrabajo As Integer = CInt(loginOApertura.IdCursoTrabajo())
+
+        ' The machine and work-course identifiers come from the monitor, so it must be created and
+        ' checked first.
+        terminalActualObjeto = New SaleContext(ConfigVending.Terminal, idMaquinaTPV, _idCursoTrabajo, LoadMode.Kind.Normal, True)
+
+        If terminalActualObjeto.TieneError Then
+            Return terminalActualObjeto.DescripcionError
+        End If
+
+        terminal = terminalActualObjeto.FilaTerminal
+        AgrupacionPantalla = CInt(terminal.Tipo_Agrupacion)
+
+        'Recarga de tarjetas
+        If ConfigVending.Tipo_Vending = 2 Then
+            _cestaTactil = New CashDrawerPeripheral(Me)
+        Else
+            _cestaTactil = New DefaultPeripheral
+        End If
+
+        For Each maquinaAuxiliar As DsTerminales.Terminales_Impresoras_AuxiliaresRow In terminalActualObjeto.ImpresorasAuxiliares
+            Traduccion.Traducir(maquinaAuxiliar.Diseno)
+            ' The design is translated for every auxiliary printer, but only printers with a
+            ' positive code are fetched.
+            If maquinaAuxiliar.Codigo_Impresora > 0 Then
+                terminalActualObjeto.ObtenerImpresora(maquinaAuxiliar.Codigo_Impresora)
+            End If
+
+        Next
+
+
+        Dim dtSeries As New DsSeriesTpv.SeriesTpvDataTable
+        Dim dc As New CapaUtil.zTableAdapter
+        ' Only series linked to this terminal with movement type 0 are read.
+        dc.Fill(dtSeries, "SeriesTpv.*", _
+                "TerminalesSeries inner Join SeriesTpv on SeriesTpv.Serie = TerminalesSeries.Serie", _
+                        String.Format("TerminalesSeries.Terminal = {0} and TerminalesSeries.TipoMovimiento = {1}", terminal.Codigo, 0), "", False, True, "")
+
+        ' Only the first matching series is used. With none, the monitor is released before the
+        ' error is returned.
+        If dtSeries.Count = 0 Then
+            loginOApertura.Dispose()
+            Return String.Format("Error 6: Serie de venta incorrecta")
+        End If
+        'Serie de venta
+        TipoVendETpv = CType(dtSeries.Rows(0), DsSeriesTpv.SeriesTpvRow)
+
+
+        'Cargar parámetros impresora ticket
+
+        Dim vImpresoras = PrinterSeriesLookup.Obtener(terminal.Codigo, TipoVendETpv.Serie, CType(0, CapaUtil.ModTiposTpv.TipoSerieEnTerminal))
+        ' Type 1 rows are ticket printers. If several match, only the first is used.
+        Dim FiltroImpresorasTicket = vImpresoras.Select("ImpNormalOpcionalComprobante=1")
+        If FiltroImpresorasTicket.Length > 0 Then
+            Dim rImpresora = CType(FiltroImpresorasTicket(0), CapaDatos.DsSeriesTpv.VistaImpresorasYDidenyosPorSerieYTerminalRow)
+
+            'Cargando Dataset de Impresoras
+            _printerConfig = New zClsImpresion.ConfiguracionImpresora(terminalActualObjeto.ObtenerImpresora(rImpresora.CodImpresora))
+            'Datos del diseño para Ticket
+            If DemoMode.DemoActivada Then
+                'Carga datos Demo
+                TpvTicket = zClsImpresion.CargarDisenyoDemo(CType(1, CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo))
+            Else
+                Traduccion.Traducir(rImpresora.Disenyo)
+                TpvTicket = Traduccion.DameDisenyo(rImpresora.Disenyo)
+            End If
+        Else
+            ' Si no hay impresora de ticket liberamos recursos, nos vamos.
+            loginOApertura.Dispose()
+            ' This branch returns, so _printerConfig is always set once execution passes this
+            ' block.
+            Return " Error 3: Parámetros  de impresión incorrecto"
+        End If
+
+
+        'Cargar parámetros impresora ticket cobro
+
+        Dim filtroImpresorasTicketCobro = vImpresoras.Select("ImpNormalOpcionalComprobante=3")
+        ' Type 3 rows are the receipt printers. A missing one aborts the load, the same as a
+        ' missing ticket printer.
+        If filtroImpresorasTicketCobro.Length > 0 Then
+            Dim rImpresora = CType(filtroImpresorasTicketCobro(0), CapaDatos.DsSeriesTpv.VistaImpresorasYDidenyosPorSerieYTerminalRow)
+            'Cargando Dataset de Impresoras de Cobro
+
+            'datos de demo
+            If DemoMode.DemoActivada Then
+                'Carga datos Demo
+                TpvTicketCobro = zClsImpresion.CargarDisenyoDemo(CType(1, CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo))
+            Else
+
+                Traduccion.Traducir(rImpresora.Disenyo)
+                TpvTicketCobro = Traduccion.DameDisenyo(rImpresora.Disenyo)
+            End If
+        Else
+            'Si no hay impresora de ticket cobro liberamos recursos, nos vamos.
+            loginOApertura.Dispose()
+            Return "Error 4:Parámetros de impresión de comprobantes incorrecto"
+        End If
+
+
+        'Cargamos información cabecera comprobante
+        Dim CodigoCommplet As Decimal = 0
+        ' CodigoCommplet stays 0 unless the licence is valid and the single-department option is
+        ' on.
+        If DemoLicense.EsValida() AndAlso ConfigVending.Departamento_Unico Then
+            CodigoCommplet = ConfigVending.Cod_Departamento_Unico
+        End If
+        ' This depends on _printerConfig, which the ticket-printer block above guarantees.
+        ControlImpresionTPV = New PrinterConfig(CType(_printerConfig.DrImpresora, DsImpresoras.ImpresorasRow))
+
+        Layout.CargarDistribucion()
+
+
+        'Carga variable con los diferentes perfiles con artículos de vending
+        ModosTrabajo.Clear()
+        ' Mode 1 is always added, and it is the only mode whose values come from typed columns.
+        ModosTrabajo.AddModosTrabajoRow(1, _
+                                                ConfigVending.Descripcion_Modo1, _
+                                                ConfigVending.Comentario_Comanda_Modo1, _
+                                                ConfigVending.Tipo_Precio, _
+                                                ConfigVending.Num_Perfil, _
+                                                ConfigVending.Ruta_Grafico_Modo1, _
+                                                ConfigVending.Empleado, _
+                                                ConfigVending.EntradaDeCodigoNumerica_Modo1)
+
+
+        'Recuerda el IdPerfil del modo 1 para no volver a crearlo
+        dicPerfiles = New Dictionary(Of Decimal, VendingProfileLoader)
+
+        'Crea el perfil predeterminado y comprueba si esta activado el importe del ticket
+        Dim pe As New VendingProfileLoader(ConfigVending.Num_Perfil, terminalActualObjeto, CodigoCommplet)
+        pe.LoadProfile()
+        ' The mode 1 profile is registered first so later modes that share its number reuse it.
+        dicPerfiles.Add(ConfigVending.Num_Perfil, pe)
+
+
+        ' Modes 2 and 3 read columns by built names, such as "Activar_Modo2". Renaming a column
+        ' makes Item throw at run time.
+        For i As Integer = 2 To 3
+
+            'Añade los perfiles para cada modo de trabajo
+            If CBool(ConfigVending.Item(String.Format("Activar_Modo{0}", i))) Then
+
+                Dim Descripcion As String = ConfigVending.Item(String.Format("Descripcion_Modo{0}", i)).ToString
+                Dim ComentarioComanda As String = ConfigVending.Item(String.Format("Comentario_Comanda_Modo{0}", i)).ToString
+                Dim RutaGrafico As String = ConfigVending.Item(String.Format("Ruta_Grafico_Modo{0}", i)).ToString
+                Dim IdPerfil As Decimal = CDec(ConfigVending.Item(String.Format("Num_Perfil_Modo{0}", i)))
+                Dim tipoPrecio As Decimal = CDec(ConfigVending.Item(String.Format("Tipo_Precio_Modo{0}", i)))
+                Dim Empleado As Decimal = CDec(ConfigVending.Item(String.Format("Empleado_Modo{0}", i)))
+                Dim EntradaDeCodigoNumerica As Boolean = CBool(ConfigVending.Item(String.Format("EntradaDeCodigoNumerica_Modo{0}", i)))
+
+                ModosTrabajo.AddModosTrabajoRow(i, _
+                                                        Descripcion, _
+                                                        ComentarioComanda, _
+                                                        tipoPrecio, _
+                                                        IdPerfil, _
+                                                        RutaGrafico, _
+                                                        Empleado, _
+                                                        EntradaDeCodigoNumerica)
+
+                ' Several modes may point to the same profile. Dictionary.Add would throw on a
+                ' repeated key, so each profile is loaded only once.
+                If Not dicPerfiles.ContainsKey(IdPerfil) Then
+                    pe = New VendingProfileLoader(IdPerfil, terminalActualObjeto, CodigoCommplet)
+                    pe.LoadProfile()
+                    dicPerfiles.Add(IdPerfil, pe)
+                End If
+
+            End If
+        Next
+
+        '28/09/2016 Comprobamos si está activado el modo de recarga de tarjetas
+        If CBool(ConfigVending.Item("Activar_RecargaTarjetas")) Then
+            ' The card recharge mode uses code 4 with profile 0 and no price type. No profile is
+            ' loaded for it, so code that reads this mode must not look it up in dicPerfiles.
+            Dim i As Integer = 4
+            Dim Descripcion As String = ConfigVending.Item("Descripcion_RecargaTarjetas").ToString
+            Dim RutaGrafico As String = ConfigVending.Item("Ruta_Grafico_RecargaTarjetas").ToString
+            ModosTrabajo.AddModosTrabajoRow(i, _
+                                                        Descripcion, _
+                                                        "", _
+                                                        0, _
+                                                        0, _
+                                                        RutaGrafico, _
+                                                        0, _
+                                                        False)
+        End If
+
+
+        ' With exactly one mode, that mode can only be mode 1, whose profile is always in
+        ' dicPerfiles. With more modes, rModoApertura and perfil stay unset here.
+        If ModosTrabajo.Count = 1 Then
+            rModoApertura = ModosTrabajo(0)
+            perfil = dicPerfiles.Item(rModoApertura.CodPerfil)
+        End If
+        ' An empty string signals that the whole setup completed.
+        Return ""
+    End Function
+#End Region
+
+    Public Class LayoutMap
+        Private nombre As String
+        Private dicDepartamentos As Dictionary(Of Decimal, List(Of Integer))
+        Private cargadoDepartamentos As Boolean
+        Private dicFamilias As Dictionary(Of Decimal, List(Of Integer))
+        Private dicPosiciones As Dictionary(Of Integer, Integer)
+        Private cargadoFamilias As Boolean
+    End Class
+
+    Public Enum SalesGrouping As Integer
+        [Single] = 1
+        ByDepartment = 2
+        ByFamily = 3
+        ByPlu = 4
+    End Enum
+
+End Class
+
+
+<Serializable()>
+Public Class ClsEstiloVending
+    Private Shared shEstiloVending As ClsEstiloVending
+
+    Public Shared DefaultImageFPEfectivo As Image
+    Public Shared DefaultImageFPTarjeta As Image
+    Public Shared DefaultImageFPTarjetaPrepago As Image
+    Public Shared DefaultImageFPBarra As Image
+    Public Shared DefaultImageScrollUp As Image
+    Public Shared DefaultImageScrollDown As Image
+    Public Shared DefaultImagePluAnterior As Image
+    Public Shared DefaultImagePluSiguiente As Image
+    Public Shared DefaultImageDepAnterior As Image
+    Public Shared DefaultImageDepSiguiente As Image
+
+    Private dicOpciones As Dictionary(Of ScreenOption, CapaUtil.IOpcionesTPVVisualizacion)
+    Private mBotonPluSiguiente As CapaUtil.IPluTPVVisualizacion
+    Private mBotonPluAnterior As CapaUtil.IPluTPVVisualizacion
+
+
+    'Propiedades para el PLU
+    Public Property PLUColor As Integer
+    Public Property PLUColorLetra As Integer
+    Public Property PLUColorBorde As Integer
+    Public Property PLUColorLetraPrecio As Integer
+
+    Public Property ContenedorPLUSFondo As Color
+    Public Property ContenedorDepartamentosFondo As Color
+
+
+    'Propiedades para el Departamento
+    Public Property DepartamentoColor As Integer
+    Public Property DepartamentoSigAntColor As Integer
+
+
+    'Moneda a mostrar en pantalla
+    Public Property Moneda As String
+
+    Public Enum ScreenOption As Integer
+        Normal = 0
+        Alternate = 1
+        Extra = 2
+        Custom = 3
+    End Enum
+
+End Class

@@ -1,0 +1,7 @@
+namespace VellaLio.Taxes.SharedRenverelNet.Log
+{
+    public interface ILog
+    {
+        void Add(string message);
+    }
+}

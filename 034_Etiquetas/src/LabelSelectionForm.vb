@@ -1,0 +1,3 @@
+Partial Class LabelSelectionForm
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class ModelConfigurationForm
+
+
+End Class

@@ -1,0 +1,45 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace My
+
+    <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("Microsoft.VisualStudio.Editors.SettingsDesigner.SettingsSingleFileGenerator", "16.3.0.0"),  _
+     Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)>  _
+    Partial Friend NotInheritable Class MySettings
+        Inherits Global.System.Configuration.ApplicationSettingsBase
+        
+        Private Shared defaultInstance As MySettings = CType(Global.System.Configuration.ApplicationSettingsBase.Synchronized(New MySettings()),MySettings)
+        
+        Public Shared ReadOnly Property Instance() As MySettings
+            Get
+                Return defaultInstance
+            End Get
+        End Property
+        
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbserver.example\SQLEXPRESS;Initial Catalog=TpvNET;Persist Security Info=T"& _ 
+            "rue;User ID=app_user;Password=<password>;Pooling=False")>  _
+        Public ReadOnly Property EtiquetasConnectionString() As String
+            Get
+                Return CType(Me("EtiquetasConnectionString"),String)
+            End Get
+        End Property
+    End Class
+End Namespace
+
+<Global.Microsoft.VisualBasic.HideModuleNameAttribute(),  _
+ Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+ Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>  _
+Friend Module SettingsModule
+    
+    <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>  _
+    Friend ReadOnly Property Settings() As Global.Etiquetas.My.MySettings
+        Get
+            Return Global.Etiquetas.My.MySettings.Instance
+        End Get
+    End Property
+End Module

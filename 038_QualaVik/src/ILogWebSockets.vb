@@ -1,0 +1,3 @@
+Public Interface ILogWebSockets
+    Sub AnyadirMensage(Msg As String)
+End Interface

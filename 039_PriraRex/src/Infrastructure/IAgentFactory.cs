@@ -1,0 +1,9 @@
+using PriraRex.AgentServiceInterface;
+
+namespace PriraRex.Infrastructure
+{
+    public interface IAgentFactory
+    {
+        IAgentManager GetManager();
+    }
+}

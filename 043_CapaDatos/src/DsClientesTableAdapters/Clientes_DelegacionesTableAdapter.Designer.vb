@@ -1,0 +1,624 @@
+Namespace DsClientesTableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true),  _
+     Global.System.ComponentModel.DataObjectAttribute(true),  _
+     Global.System.ComponentModel.DesignerAttribute("Microsoft.VSDesigner.DataSource.Design.TableAdapterDesigner, Microsoft.VSDesigner"& _ 
+        ", Version=10.0.0.0, Culture=neutral, PublicKeyToken=b03f5f7f11d50a3a"),  _
+     Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+    Public Class Clientes_DelegacionesTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private WithEvents _adapter As Global.System.Data.SqlClient.SqlDataAdapter
+        
+        Private _connection As Global.System.Data.SqlClient.SqlConnection
+        
+        Private _commandCollection() As Global.System.Data.SqlClient.SqlCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.SqlClient.SqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Property Connection() As Global.System.Data.SqlClient.SqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+            Set
+                Me._connection = value
+                If (Not (Me.Adapter.InsertCommand) Is Nothing) Then
+                    Me.Adapter.InsertCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.DeleteCommand) Is Nothing) Then
+                    Me.Adapter.DeleteCommand.Connection = value
+                End If
+                If (Not (Me.Adapter.UpdateCommand) Is Nothing) Then
+                    Me.Adapter.UpdateCommand.Connection = value
+                End If
+                Dim i As Integer = 0
+                Do While (i < Me.CommandCollection.Length)
+                    If (Not (Me.CommandCollection(i)) Is Nothing) Then
+                        CType(Me.CommandCollection(i),Global.System.Data.SqlClient.SqlCommand).Connection = value
+                    End If
+                    i = (i + 1)
+                Loop
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.SqlClient.SqlCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.SqlClient.SqlDataAdapter()
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping()
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "Clientes_Delegaciones"
+            tableMapping.ColumnMappings.Add("Codigo", "Codigo")
+            tableMapping.ColumnMappings.Add("Linea", "Linea")
+            tableMapping.ColumnMappings.Add("Delegacion", "Delegacion")
+            tableMapping.ColumnMappings.Add("Nombre", "Nombre")
+            tableMapping.ColumnMappings.Add("Direccion1", "Direccion1")
+            tableMapping.ColumnMappings.Add("Direccion2", "Direccion2")
+            tableMapping.ColumnMappings.Add("Codigo_Postal", "Codigo_Postal")
+            tableMapping.ColumnMappings.Add("Poblacion", "Poblacion")
+            tableMapping.ColumnMappings.Add("Provincia", "Provincia")
+            tableMapping.ColumnMappings.Add("Telefono1", "Telefono1")
+            tableMapping.ColumnMappings.Add("Telefono2", "Telefono2")
+            tableMapping.ColumnMappings.Add("Fax", "Fax")
+            tableMapping.ColumnMappings.Add("E_Mail", "E_Mail")
+            tableMapping.ColumnMappings.Add("Codigo_Agencia", "Codigo_Agencia")
+            tableMapping.ColumnMappings.Add("Nombre_Agencia", "Nombre_Agencia")
+            tableMapping.ColumnMappings.Add("Persona_Contacto", "Persona_Contacto")
+            Me._adapter.TableMappings.Add(tableMapping)
+            Me._adapter.DeleteCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.DeleteCommand.Connection = Me.Connection
+            Me._adapter.DeleteCommand.CommandText = "DELETE FROM [dbo].[Clientes_Delegaciones] WHERE (([Codigo] = @Original_Codigo) A"& _ 
+                "ND ([Linea] = @Original_Linea) AND ([Delegacion] = @Original_Delegacion) AND (["& _ 
+                "Nombre] = @Original_Nombre) AND ([Direccion1] = @Original_Direccion1) AND ([Dire"& _ 
+                "ccion2] = @Original_Direccion2) AND ([Codigo_Postal] = @Original_Codigo_Postal) "& _ 
+                "AND ([Poblacion] = @Original_Poblacion) AND ([Provincia] = @Original_Provincia) "& _ 
+                "AND ([Telefono1] = @Original_Telefono1) AND ([Telefono2] = @Original_Telefono2)"& _ 
+                " AND ([Fax] = @Original_Fax) AND ([E_Mail] = @Original_E_Mail) AND ([Codigo_Agen"& _ 
+                "cia] = @Original_Codigo_Agencia) AND ([Nombre_Agencia] = @Original_Nombre_Agenci"& _ 
+                "a) AND ([Persona_Contacto] = @Original_Persona_Contacto))"
+            Me._adapter.DeleteCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Codigo", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 6, 0, "Codigo", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Linea", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 5, 0, "Linea", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Delegacion", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 2, 0, "Delegacion", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Nombre", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Nombre", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Direccion1", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Direccion1", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Direccion2", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Direccion2", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Codigo_Postal", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Codigo_Postal", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Poblacion", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Poblacion", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Provincia", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Provincia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Telefono1", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefono1", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Telefono2", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefono2", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Fax", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_E_Mail", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E_Mail", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Codigo_Agencia", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 3, 0, "Codigo_Agencia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Nombre_Agencia", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Nombre_Agencia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.DeleteCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Persona_Contacto", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Persona_Contacto", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.InsertCommand.Connection = Me.Connection
+            Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[Clientes_Delegaciones] ([Codigo], [Linea], [Delegacion], [Nom"& _ 
+                "bre], [Direccion1], [Direccion2], [Codigo_Postal], [Poblacion], [Provincia], [Te"& _ 
+                "lefono1], [Telefono2], [Fax], [E_Mail], [Codigo_Agencia], [Nombre_Agencia], [Pe"& _ 
+                "rsona_Contacto]) VALUES (@Codigo, @Linea, @Delegacion, @Nombre, @Direccion1, @Di"& _ 
+                "reccion2, @Codigo_Postal, @Poblacion, @Provincia, @Telefono1, @Telefono2, @Fax, "& _ 
+                "@E_Mail, @Codigo_Agencia, @Nombre_Agencia, @Persona_Contacto);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Codigo, Linea, Delegacion, Nom"& _ 
+                "bre, Direccion1, Direccion2, Codigo_Postal, Poblacion, Provincia, Telefono1, Tel"& _ 
+                "efono2, Fax, E_Mail, Codigo_Agencia, Nombre_Agencia, Persona_Contacto FROM Clien"& _ 
+                "tes_Delegaciones WHERE (Codigo = @Codigo) AND (Linea = @Linea)"
+            Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Codigo", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 6, 0, "Codigo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Linea", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 5, 0, "Linea", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Delegacion", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 2, 0, "Delegacion", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Nombre", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Nombre", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Direccion1", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Direccion1", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Direccion2", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Direccion2", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Codigo_Postal", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Codigo_Postal", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Poblacion", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Poblacion", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Provincia", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Provincia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Telefono1", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefono1", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Telefono2", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefono2", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Fax", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@E_Mail", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E_Mail", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Codigo_Agencia", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 3, 0, "Codigo_Agencia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Nombre_Agencia", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Nombre_Agencia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Persona_Contacto", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Persona_Contacto", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand = New Global.System.Data.SqlClient.SqlCommand()
+            Me._adapter.UpdateCommand.Connection = Me.Connection
+            Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[Clientes_Delegaciones] SET [Codigo] = @Codigo, [Linea] = @Linea, ["& _ 
+                "Delegacion] = @Delegacion, [Nombre] = @Nombre, [Direccion1] = @Direccion1, [Dire"& _ 
+                "ccion2] = @Direccion2, [Codigo_Postal] = @Codigo_Postal, [Poblacion] = @Poblacio"& _ 
+                "n, [Provincia] = @Provincia, [Telefono1] = @Telefono1, [Telefono2] = @Telefono2,"& _ 
+                " [Fax] = @Fax, [E_Mail] = @E_Mail, [Codigo_Agencia] = @Codigo_Agencia, [Nombre_A"& _ 
+                "gencia] = @Nombre_Agencia, [Persona_Contacto] = @Persona_Contacto WHERE (([Codig"& _ 
+                "o] = @Original_Codigo) AND ([Linea] = @Original_Linea) AND ([Delegacion] = @Orig"& _ 
+                "inal_Delegacion) AND ([Nombre] = @Original_Nombre) AND ([Direccion1] = @Original"& _ 
+                "_Direccion1) AND ([Direccion2] = @Original_Direccion2) AND ([Codigo_Postal] = @O"& _ 
+                "riginal_Codigo_Postal) AND ([Poblacion] = @Original_Poblacion) AND ([Provincia] "& _ 
+                "= @Original_Provincia) AND ([Telefono1] = @Original_Telefono1) AND ([Telefono2] "& _ 
+                "= @Original_Telefono2) AND ([Fax] = @Original_Fax) AND ([E_Mail] = @Original_E_M"& _ 
+                "ail) AND ([Codigo_Agencia] = @Original_Codigo_Agencia) AND ([Nombre_Agencia] = "& _ 
+                "@Original_Nombre_Agencia) AND ([Persona_Contacto] = @Original_Persona_Contacto))"& _ 
+                ";"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Codigo, Linea, Delegacion, Nombre, Direccion1, Direccion2, Codigo_Posta"& _ 
+                "l, Poblacion, Provincia, Telefono1, Telefono2, Fax, E_Mail, Codigo_Agencia, Nomb"& _ 
+                "re_Agencia, Persona_Contacto FROM Clientes_Delegaciones WHERE (Codigo = @Codigo)"& _ 
+                " AND (Linea = @Linea)"
+            Me._adapter.UpdateCommand.CommandType = Global.System.Data.CommandType.Text
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Codigo", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 6, 0, "Codigo", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Linea", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 5, 0, "Linea", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Delegacion", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 2, 0, "Delegacion", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Nombre", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Nombre", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Direccion1", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Direccion1", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Direccion2", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Direccion2", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Codigo_Postal", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Codigo_Postal", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Poblacion", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Poblacion", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Provincia", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Provincia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Telefono1", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefono1", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Telefono2", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefono2", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Fax", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@E_Mail", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E_Mail", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Codigo_Agencia", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 3, 0, "Codigo_Agencia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Nombre_Agencia", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Nombre_Agencia", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Persona_Contacto", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Persona_Contacto", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Codigo", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 6, 0, "Codigo", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Linea", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 5, 0, "Linea", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Delegacion", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 2, 0, "Delegacion", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Nombre", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Nombre", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Direccion1", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Direccion1", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Direccion2", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Direccion2", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Codigo_Postal", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Codigo_Postal", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Poblacion", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Poblacion", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Provincia", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Provincia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Telefono1", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefono1", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Telefono2", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Telefono2", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Fax", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Fax", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_E_Mail", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "E_Mail", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Codigo_Agencia", Global.System.Data.SqlDbType.Decimal, 0, Global.System.Data.ParameterDirection.Input, 3, 0, "Codigo_Agencia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Nombre_Agencia", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Nombre_Agencia", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+            Me._adapter.UpdateCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Original_Persona_Contacto", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Persona_Contacto", Global.System.Data.DataRowVersion.Original, false, Nothing, "", "", ""))
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.SqlClient.SqlConnection()
+            Me._connection.ConnectionString = My.MySettings.Default.CapaDatosConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.SqlClient.SqlCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.SqlClient.SqlCommand()
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT Codigo, Linea, Delegacion, Nombre, Direccion1, Direccion2, Codigo_Postal,"& _ 
+                " Poblacion, Provincia, Telefono1, Telefono2, Fax, E_Mail, Codigo_Agencia, Nombre"& _ 
+                "_Agencia, Persona_Contacto FROM dbo.Clientes_Delegaciones"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As DsClientes.Clientes_DelegacionesDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
+        Public Overloads Overridable Function GetData() As DsClientes.Clientes_DelegacionesDataTable
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            Dim dataTable As DsClientes.Clientes_DelegacionesDataTable = New DsClientes.Clientes_DelegacionesDataTable()
+            Me.Adapter.Fill(dataTable)
+            Return dataTable
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataTable As DsClientes.Clientes_DelegacionesDataTable) As Integer
+            Return Me.Adapter.Update(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataSet As DsClientes) As Integer
+            Return Me.Adapter.Update(dataSet, "Clientes_Delegaciones")
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRow As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(New Global.System.Data.DataRow() {dataRow})
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
+        Public Overloads Overridable Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, true)>  _
+        Public Overloads Overridable Function Delete(ByVal Original_Codigo As Decimal, ByVal Original_Linea As Decimal, ByVal Original_Delegacion As Decimal, ByVal Original_Nombre As String, ByVal Original_Direccion1 As String, ByVal Original_Direccion2 As String, ByVal Original_Codigo_Postal As String, ByVal Original_Poblacion As String, ByVal Original_Provincia As String, ByVal Original_Telefono1 As String, ByVal Original_Telefono2 As String, ByVal Original_Fax As String, ByVal Original_E_Mail As String, ByVal Original_Codigo_Agencia As Decimal, ByVal Original_Nombre_Agencia As String, ByVal Original_Persona_Contacto As String) As Integer
+            Me.Adapter.DeleteCommand.Parameters(0).Value = CType(Original_Codigo,Decimal)
+            Me.Adapter.DeleteCommand.Parameters(1).Value = CType(Original_Linea,Decimal)
+            Me.Adapter.DeleteCommand.Parameters(2).Value = CType(Original_Delegacion,Decimal)
+            If (Original_Nombre Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Nombre")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(3).Value = CType(Original_Nombre,String)
+            End If
+            If (Original_Direccion1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Direccion1")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(4).Value = CType(Original_Direccion1,String)
+            End If
+            If (Original_Direccion2 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Direccion2")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(5).Value = CType(Original_Direccion2,String)
+            End If
+            If (Original_Codigo_Postal Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Codigo_Postal")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(6).Value = CType(Original_Codigo_Postal,String)
+            End If
+            If (Original_Poblacion Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Poblacion")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(7).Value = CType(Original_Poblacion,String)
+            End If
+            If (Original_Provincia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Provincia")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(8).Value = CType(Original_Provincia,String)
+            End If
+            If (Original_Telefono1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Telefono1")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(9).Value = CType(Original_Telefono1,String)
+            End If
+            If (Original_Telefono2 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Telefono2")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(10).Value = CType(Original_Telefono2,String)
+            End If
+            If (Original_Fax Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Fax")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(11).Value = CType(Original_Fax,String)
+            End If
+            If (Original_E_Mail Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_E_Mail")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(12).Value = CType(Original_E_Mail,String)
+            End If
+            Me.Adapter.DeleteCommand.Parameters(13).Value = CType(Original_Codigo_Agencia,Decimal)
+            If (Original_Nombre_Agencia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Nombre_Agencia")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(14).Value = CType(Original_Nombre_Agencia,String)
+            End If
+            If (Original_Persona_Contacto Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Persona_Contacto")
+            Else
+                Me.Adapter.DeleteCommand.Parameters(15).Value = CType(Original_Persona_Contacto,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.DeleteCommand.Connection.State
+            If ((Me.Adapter.DeleteCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.DeleteCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.DeleteCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.DeleteCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Insert, true)>  _
+        Public Overloads Overridable Function Insert(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Delegacion As Decimal, ByVal Nombre As String, ByVal Direccion1 As String, ByVal Direccion2 As String, ByVal Codigo_Postal As String, ByVal Poblacion As String, ByVal Provincia As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Fax As String, ByVal E_Mail As String, ByVal Codigo_Agencia As Decimal, ByVal Nombre_Agencia As String, ByVal Persona_Contacto As String) As Integer
+            Me.Adapter.InsertCommand.Parameters(0).Value = CType(Codigo,Decimal)
+            Me.Adapter.InsertCommand.Parameters(1).Value = CType(Linea,Decimal)
+            Me.Adapter.InsertCommand.Parameters(2).Value = CType(Delegacion,Decimal)
+            If (Nombre Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Nombre")
+            Else
+                Me.Adapter.InsertCommand.Parameters(3).Value = CType(Nombre,String)
+            End If
+            If (Direccion1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Direccion1")
+            Else
+                Me.Adapter.InsertCommand.Parameters(4).Value = CType(Direccion1,String)
+            End If
+            If (Direccion2 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Direccion2")
+            Else
+                Me.Adapter.InsertCommand.Parameters(5).Value = CType(Direccion2,String)
+            End If
+            If (Codigo_Postal Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Codigo_Postal")
+            Else
+                Me.Adapter.InsertCommand.Parameters(6).Value = CType(Codigo_Postal,String)
+            End If
+            If (Poblacion Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Poblacion")
+            Else
+                Me.Adapter.InsertCommand.Parameters(7).Value = CType(Poblacion,String)
+            End If
+            If (Provincia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Provincia")
+            Else
+                Me.Adapter.InsertCommand.Parameters(8).Value = CType(Provincia,String)
+            End If
+            If (Telefono1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Telefono1")
+            Else
+                Me.Adapter.InsertCommand.Parameters(9).Value = CType(Telefono1,String)
+            End If
+            If (Telefono2 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Telefono2")
+            Else
+                Me.Adapter.InsertCommand.Parameters(10).Value = CType(Telefono2,String)
+            End If
+            If (Fax Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Fax")
+            Else
+                Me.Adapter.InsertCommand.Parameters(11).Value = CType(Fax,String)
+            End If
+            If (E_Mail Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("E_Mail")
+            Else
+                Me.Adapter.InsertCommand.Parameters(12).Value = CType(E_Mail,String)
+            End If
+            Me.Adapter.InsertCommand.Parameters(13).Value = CType(Codigo_Agencia,Decimal)
+            If (Nombre_Agencia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Nombre_Agencia")
+            Else
+                Me.Adapter.InsertCommand.Parameters(14).Value = CType(Nombre_Agencia,String)
+            End If
+            If (Persona_Contacto Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Persona_Contacto")
+            Else
+                Me.Adapter.InsertCommand.Parameters(15).Value = CType(Persona_Contacto,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.InsertCommand.Connection.State
+            If ((Me.Adapter.InsertCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.InsertCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.InsertCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Delegacion As Decimal, ByVal Nombre As String, ByVal Direccion1 As String, ByVal Direccion2 As String, ByVal Codigo_Postal As String, ByVal Poblacion As String, ByVal Provincia As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Fax As String, ByVal E_Mail As String, ByVal Codigo_Agencia As Decimal, ByVal Nombre_Agencia As String, ByVal Persona_Contacto As String, ByVal Original_Codigo As Decimal, ByVal Original_Linea As Decimal, ByVal Original_Delegacion As Decimal, ByVal Original_Nombre As String, ByVal Original_Direccion1 As String, ByVal Original_Direccion2 As String, ByVal Original_Codigo_Postal As String, ByVal Original_Poblacion As String, ByVal Original_Provincia As String, ByVal Original_Telefono1 As String, ByVal Original_Telefono2 As String, ByVal Original_Fax As String, ByVal Original_E_Mail As String, ByVal Original_Codigo_Agencia As Decimal, ByVal Original_Nombre_Agencia As String, ByVal Original_Persona_Contacto As String) As Integer
+            Me.Adapter.UpdateCommand.Parameters(0).Value = CType(Codigo,Decimal)
+            Me.Adapter.UpdateCommand.Parameters(1).Value = CType(Linea,Decimal)
+            Me.Adapter.UpdateCommand.Parameters(2).Value = CType(Delegacion,Decimal)
+            If (Nombre Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Nombre")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(3).Value = CType(Nombre,String)
+            End If
+            If (Direccion1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Direccion1")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(4).Value = CType(Direccion1,String)
+            End If
+            If (Direccion2 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Direccion2")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(5).Value = CType(Direccion2,String)
+            End If
+            If (Codigo_Postal Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Codigo_Postal")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(6).Value = CType(Codigo_Postal,String)
+            End If
+            If (Poblacion Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Poblacion")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(7).Value = CType(Poblacion,String)
+            End If
+            If (Provincia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Provincia")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(8).Value = CType(Provincia,String)
+            End If
+            If (Telefono1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Telefono1")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(9).Value = CType(Telefono1,String)
+            End If
+            If (Telefono2 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Telefono2")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(10).Value = CType(Telefono2,String)
+            End If
+            If (Fax Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Fax")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(11).Value = CType(Fax,String)
+            End If
+            If (E_Mail Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("E_Mail")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(12).Value = CType(E_Mail,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(13).Value = CType(Codigo_Agencia,Decimal)
+            If (Nombre_Agencia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Nombre_Agencia")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(14).Value = CType(Nombre_Agencia,String)
+            End If
+            If (Persona_Contacto Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Persona_Contacto")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(15).Value = CType(Persona_Contacto,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(16).Value = CType(Original_Codigo,Decimal)
+            Me.Adapter.UpdateCommand.Parameters(17).Value = CType(Original_Linea,Decimal)
+            Me.Adapter.UpdateCommand.Parameters(18).Value = CType(Original_Delegacion,Decimal)
+            If (Original_Nombre Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Nombre")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(19).Value = CType(Original_Nombre,String)
+            End If
+            If (Original_Direccion1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Direccion1")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(20).Value = CType(Original_Direccion1,String)
+            End If
+            If (Original_Direccion2 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Direccion2")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(21).Value = CType(Original_Direccion2,String)
+            End If
+            If (Original_Codigo_Postal Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Codigo_Postal")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(22).Value = CType(Original_Codigo_Postal,String)
+            End If
+            If (Original_Poblacion Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Poblacion")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(23).Value = CType(Original_Poblacion,String)
+            End If
+            If (Original_Provincia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Provincia")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(24).Value = CType(Original_Provincia,String)
+            End If
+            If (Original_Telefono1 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Telefono1")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(25).Value = CType(Original_Telefono1,String)
+            End If
+            If (Original_Telefono2 Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Telefono2")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(26).Value = CType(Original_Telefono2,String)
+            End If
+            If (Original_Fax Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Fax")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(27).Value = CType(Original_Fax,String)
+            End If
+            If (Original_E_Mail Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_E_Mail")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(28).Value = CType(Original_E_Mail,String)
+            End If
+            Me.Adapter.UpdateCommand.Parameters(29).Value = CType(Original_Codigo_Agencia,Decimal)
+            If (Original_Nombre_Agencia Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Nombre_Agencia")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(30).Value = CType(Original_Nombre_Agencia,String)
+            End If
+            If (Original_Persona_Contacto Is Nothing) Then
+                Throw New Global.System.ArgumentNullException("Original_Persona_Contacto")
+            Else
+                Me.Adapter.UpdateCommand.Parameters(31).Value = CType(Original_Persona_Contacto,String)
+            End If
+            Dim previousConnectionState As Global.System.Data.ConnectionState = Me.Adapter.UpdateCommand.Connection.State
+            If ((Me.Adapter.UpdateCommand.Connection.State And Global.System.Data.ConnectionState.Open)  _
+                        <> Global.System.Data.ConnectionState.Open) Then
+                Me.Adapter.UpdateCommand.Connection.Open
+            End If
+            Try 
+                Dim returnValue As Integer = Me.Adapter.UpdateCommand.ExecuteNonQuery
+                Return returnValue
+            Finally
+                If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
+                    Me.Adapter.UpdateCommand.Connection.Close
+                End If
+            End Try
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0"),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Update, true)>  _
+        Public Overloads Overridable Function Update(ByVal Delegacion As Decimal, ByVal Nombre As String, ByVal Direccion1 As String, ByVal Direccion2 As String, ByVal Codigo_Postal As String, ByVal Poblacion As String, ByVal Provincia As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Fax As String, ByVal E_Mail As String, ByVal Codigo_Agencia As Decimal, ByVal Nombre_Agencia As String, ByVal Persona_Contacto As String, ByVal Original_Codigo As Decimal, ByVal Original_Linea As Decimal, ByVal Original_Delegacion As Decimal, ByVal Original_Nombre As String, ByVal Original_Direccion1 As String, ByVal Original_Direccion2 As String, ByVal Original_Codigo_Postal As String, ByVal Original_Poblacion As String, ByVal Original_Provincia As String, ByVal Original_Telefono1 As String, ByVal Original_Telefono2 As String, ByVal Original_Fax As String, ByVal Original_E_Mail As String, ByVal Original_Codigo_Agencia As Decimal, ByVal Original_Nombre_Agencia As String, ByVal Original_Persona_Contacto As String) As Integer
+            Return Me.Update(Original_Codigo, Original_Linea, Delegacion, Nombre, Direccion1, Direccion2, Codigo_Postal, Poblacion, Provincia, Telefono1, Telefono2, Fax, E_Mail, Codigo_Agencia, Nombre_Agencia, Persona_Contacto, Original_Codigo, Original_Linea, Original_Delegacion, Original_Nombre, Original_Direccion1, Original_Direccion2, Original_Codigo_Postal, Original_Poblacion, Original_Provincia, Original_Telefono1, Original_Telefono2, Original_Fax, Original_E_Mail, Original_Codigo_Agencia, Original_Nombre_Agencia, Original_Persona_Contacto)
+        End Function
+    End Class
+    
+End Namespace

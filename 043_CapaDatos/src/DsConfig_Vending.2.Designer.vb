@@ -1,0 +1,168 @@
+Option Strict Off
+Option Explicit On
+
+Partial Public Class DsConfig_Vending
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class Config_VendingDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Config_VendingRow)
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Function FindByTerminal(ByVal Terminal As Decimal) As Config_VendingRow
+            Return CType(Me.Rows.Find(New Object() {Terminal}),Config_VendingRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Config_VendingDataTable = CType(MyBase.Clone,Config_VendingDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Config_VendingDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "16.0.0.0")>  _
+        Friend Sub InitVars()
+            Me.columnTerminal = MyBase.Columns("Terminal")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnNum_Perfil = MyBase.Columns("Num_Perfil")
+            Me.columnTipo_Precio = MyBase.Columns("Tipo_Precio")
+            Me.columnPassWord = MyBase.Columns("PassWord")
+            Me.columnNombre_Establecimiento = MyBase.Columns("Nombre_Establecimiento")
+            Me.columnRuta_Grafico = MyBase.Columns("Ruta_Grafico")
+            Me.columnColor_Fondo_Boton_1 = MyBase.Columns("Color_Fondo_Boton_1")
+            Me.columnColor_Letra_Boton_1 = MyBase.Columns("Color_Letra_Boton_1")
+            Me.columnColor_Fondo_Precio_1 = MyBase.Columns("Color_Fondo_Precio_1")
+            Me.columnColor_Letra_Precio_1 = MyBase.Columns("Color_Letra_Precio_1")
+            Me.columnColor_Circulo_1 = MyBase.Columns("Color_Circulo_1")
+            Me.columnColor_Circulo_Seleccionada_1 = MyBase.Columns("Color_Circulo_Seleccionada_1")
+            Me.columnColor_Fondo_Boton_2 = MyBase.Columns("Color_Fondo_Boton_2")
+            Me.columnColor_Letra_Boton_2 = MyBase.Columns("Color_Letra_Boton_2")
+            Me.columnColor_Fondo_Precio_2 = MyBase.Columns("Color_Fondo_Precio_2")
+            Me.columnColor_Letra_Precio_2 = MyBase.Columns("Color_Letra_Precio_2")
+            Me.columnColor_Circulo_2 = MyBase.Columns("Color_Circulo_2")
+            Me.columnColor_Circulo_Seleccionada_2 = MyBase.Columns("Color_Circulo_Seleccionada_2")
+            Me.columnEmpleado = MyBase.Columns("Empleado")
+            Me.columnFormaPago_Tarjeta = MyBase.Columns("FormaPago_Tarjeta")
+            Me.columnMostrarDesc_SelecIdioma = MyBase.Columns("MostrarDesc_SelecIdioma")
+            Me.columnRuta_Bandera_Idioma = MyBase.Columns("Ruta_Bandera_Idioma")
+            Me.columnDescripcion_Idioma = MyBase.Columns("Descripcion_Idioma")
+            Me.columnCerrarDoc_ConTarjeta = MyBase.Columns("CerrarDoc_ConTarjeta")
+            Me.columnCerrarDoc_AlContado = MyBase.Columns("CerrarDoc_AlContado")
+            Me.columnCerrarDoc_PagoEnBarra = MyBase.Columns("CerrarDoc_PagoEnBarra")
+            Me.columnColor_Fondo_Boton_3 = MyBase.Columns("Color_Fondo_Boton_3")
+            Me.columnColor_Letra_Boton_3 = MyBase.Columns("Color_Letra_Boton_3")
+            Me.columnColor_Fondo_Precio_3 = MyBase.Columns("Color_Fondo_Precio_3")
+            Me.columnColor_Letra_Precio_3 = MyBase.Columns("Color_Letra_Precio_3")
+            Me.columnColor_Circulo_3 = MyBase.Columns("Color_Circulo_3")
+            Me.columnColor_Circulo_Seleccionada_3 = MyBase.Columns("Color_Circulo_Seleccionada_3")
+            Me.columnTiempoParaCancelarComanda = MyBase.Columns("TiempoParaCancelarComanda")
+            Me.columnColor_Fondo_PantallaPrincipal = MyBase.Columns("Color_Fondo_PantallaPrincipal")
+            Me.columnColor_Fondo_Comanda = MyBase.Columns("Color_Fondo_Comanda")
+            Me.columnColor_Letra_Comanda = MyBase.Columns("Color_Letra_Comanda")
+            Me.columnColor_Letra_Articulos_SubTitulos = MyBase.Columns("Color_Letra_Articulos_SubTitulos")
+            Me.columnColor_Fondo_PantallaPacks = MyBase.Columns("Color_Fondo_PantallaPacks")
+            Me.columnColor_Letra_Articulos_SubTitulos_Packs = MyBase.Columns("Color_Letra_Articulos_SubTitulos_Packs")
+            Me.columnMostrar_Puntero = MyBase.Columns("Mostrar_Puntero")
+            Me.columnTipo_Vending = MyBase.Columns("Tipo_Vending")
+            Me.columnDepartamento_Unico = MyBase.Columns("Departamento_Unico")
+            Me.columnCod_Departamento_Unico = MyBase.Columns("Cod_Departamento_Unico")
+            Me.columnTiempoTransicion = MyBase.Columns("TiempoTransicion")
+            Me.columnDescripcion_Modo1 = MyBase.Columns("Descripcion_Modo1")
+            Me.columnComentario_Comanda_Modo1 = MyBase.Columns("Comentario_Comanda_Modo1")
+            Me.columnRuta_Grafico_Modo1 = MyBase.Columns("Ruta_Grafico_Modo1")
+            Me.columnActivar_Modo2 = MyBase.Columns("Activar_Modo2")
+            Me.columnDescripcion_Modo2 = MyBase.Columns("Descripcion_Modo2")
+            Me.columnComentario_Comanda_Modo2 = MyBase.Columns("Comentario_Comanda_Modo2")
+            Me.columnRuta_Grafico_Modo2 = MyBase.Columns("Ruta_Grafico_Modo2")
+            Me.columnNum_Perfil_Modo2 = MyBase.Columns("Num_Perfil_Modo2")
+            Me.columnTipo_Precio_Modo2 = MyBase.Columns("Tipo_Precio_Modo2")
+            Me.columnEmpleado_Modo2 = MyBase.Columns("Empleado_Modo2")
+            Me.columnActivar_Modo3 = MyBase.Columns("Activar_Modo3")
+            Me.columnDescripcion_Modo3 = MyBase.Columns("Descripcion_Modo3")
+            Me.columnComentario_Comanda_Modo3 = MyBase.Columns("Comentario_Comanda_Modo3")
+            Me.columnRuta_Grafico_Modo3 = MyBase.Columns("Ruta_Grafico_Modo3")
+            Me.columnNum_Perfil_Modo3 = MyBase.Columns("Num_Perfil_Modo3")
+            Me.columnTipo_Precio_Modo3 = MyBase.Columns("Tipo_Precio_Modo3")
+            Me.columnEmpleado_Modo3 = MyBase.Columns("Empleado_Modo3")
+            Me.columnColor_Nombre_Establecimiento = MyBase.Columns("Color_Nombre_Establecimiento")
+            Me.columnColor_Botones_PantallaPrincipal = MyBase.Columns("Color_Botones_PantallaPrincipal")
+            Me.columnColor_Botones_PantallaPrincipal_Pulsado = MyBase.Columns("Color_Botones_PantallaPrincipal_Pulsado")
+            Me.columnColor_Botones_PantallaPrincipal_Borde = MyBase.Columns("Color_Botones_PantallaPrincipal_Borde")
+            Me.columnArticulos_Con_Borde = MyBase.Columns("Articulos_Con_Borde")
+            Me.columnDepartamentos_Con_Borde = MyBase.Columns("Departamentos_Con_Borde")
+            Me.columnColor_Fondo_Boton_Siguiente_Dep = MyBase.Columns("Color_Fondo_Boton_Siguiente_Dep")
+            Me.columnColor_Borde_Boton_Siguiente_Dep = MyBase.Columns("Color_Borde_Boton_Siguiente_Dep")
+            Me.columnColor_Botones_PantallaPacks = MyBase.Columns("Color_Botones_PantallaPacks")
+            Me.columnColor_Botones_PantallaPacks_Pulsado = MyBase.Columns("Color_Botones_PantallaPacks_Pulsado")
+            Me.columnColor_Botones_PantallaPacks_Borde = MyBase.Columns("Color_Botones_PantallaPacks_Borde")
+            Me.columnColor_TotalComanda_Fondo = MyBase.Columns("Color_TotalComanda_Fondo")
+            Me.columnColor_TotalComanda_Texto = MyBase.Columns("Color_TotalComanda_Texto")
+            Me.columnColor_TotalComanda_Borde = MyBase.Columns("Color_TotalComanda_Borde")
+            Me.columnColor_TotalPack_Fondo = MyBase.Columns("Color_TotalPack_Fondo")
+            Me.columnColor_TotalPack_Texto = MyBase.Columns("Color_TotalPack_Texto")
+            Me.columnColor_TotalPack_Borde = MyBase.Columns("Color_TotalPack_Borde")
+            Me.columnComanda_Con_Borde = MyBase.Columns("Comanda_Con_Borde")
+            Me.columnColor_Borde_Comanda = MyBase.Columns("Color_Borde_Comanda")
+            Me.columnRuta_Grafico_Siguiente_Plus = MyBase.Columns("Ruta_Grafico_Siguiente_Plus")
+            Me.columnRuta_Grafico_Anterior_Plus = MyBase.Columns("Ruta_Grafico_Anterior_Plus")
+            Me.columnRuta_Grafico_Pago_Efectivo = MyBase.Columns("Ruta_Grafico_Pago_Efectivo")
+            Me.columnRuta_Grafico_Pago_Tarjeta = MyBase.Columns("Ruta_Grafico_Pago_Tarjeta")
+            Me.columnRuta_Grafico_Pago_Barra = MyBase.Columns("Ruta_Grafico_Pago_Barra")
+            Me.columnColor_Texto_Pago_Efectivo = MyBase.Columns("Color_Texto_Pago_Efectivo")
+            Me.columnColor_Texto_Pago_Tarjeta = MyBase.Columns("Color_Texto_Pago_Tarjeta")
+            Me.columnColor_Texto_Pago_Barra = MyBase.Columns("Color_Texto_Pago_Barra")
+            Me.columnRuta_Grafico_Siguiente_Dep = MyBase.Columns("Ruta_Grafico_Siguiente_Dep")
+            Me.columnRuta_Grafico_Anterior_Dep = MyBase.Columns("Ruta_Grafico_Anterior_Dep")
+            Me.columnRuta_Grafico_Scroll_Comanda_Up = MyBase.Columns("Ruta_Grafico_Scroll_Comanda_Up")
+            Me.columnRuta_Grafico_Scroll_Comanda_Down = MyBase.Columns("Ruta_Grafico_Scroll_Comanda_Down")
+            Me.columnColor_Boton_Scroll_Comanda = MyBase.Columns("Color_Boton_Scroll_Comanda")
+            Me.columnColor_Boton_Scroll_Comanda_Pulsado = MyBase.Columns("Color_Boton_Scroll_Comanda_Pulsado")
+            Me.columnColor_Boton_Scroll_Comanda_Borde = MyBase.Columns("Color_Boton_Scroll_Comanda_Borde")
+            Me.columnRuta_Grafico_Scroll_Packs_Up = MyBase.Columns("Ruta_Grafico_Scroll_Packs_Up")
+            Me.columnRuta_Grafico_Scroll_Packs_Down = MyBase.Columns("Ruta_Grafico_Scroll_Packs_Down")
+            Me.columnColor_Boton_Scroll_Packs_Pulsado = MyBase.Columns("Color_Boton_Scroll_Packs_Pulsado")
+            Me.columnColor_Boton_Scroll_Packs = MyBase.Columns("Color_Boton_Scroll_Packs")
+            Me.columnColor_Boton_Scroll_Packs_Borde = MyBase.Columns("Color_Boton_Scroll_Packs_Borde")
+            Me.columnColor_FondoRow_Comanda = MyBase.Columns("Color_FondoRow_Comanda")
+            Me.columnColor_FondoRowAlternate_Comanda = MyBase.Columns("Color_FondoRowAlternate_Comanda")
+            Me.columnColor_FondoRowSelected_Comanda = MyBase.Columns("Color_FondoRowSelected_Comanda")
+            Me.columnColor_LetraRowSelected_Comanda = MyBase.Columns("Color_LetraRowSelected_Comanda")
+            Me.columnColor_Fondo_GridPacks = MyBase.Columns("Color_Fondo_GridPacks")
+            Me.columnColor_Letra_GridPacks = MyBase.Columns("Color_Letra_GridPacks")
+            Me.columnColor_FondoRow_GridPacks = MyBase.Columns("Color_FondoRow_GridPacks")
+            Me.columnColor_FondoRowAlternate_GridPacks = MyBase.Columns("Color_FondoRowAlternate_GridPacks")
+            Me.columnColor_FondoRowSelected_GridPacks = MyBase.Columns("Color_FondoRowSelected_GridPacks")
+            Me.columnColor_LetraRowSelected_GridPacks = MyBase.Columns("Color_LetraRowSelected_GridPacks")
+            Me.columnGridPacks_Con_Borde = MyBase.Columns("GridPacks_Con_Borde")
+            Me.columnColor_Borde_GridPacks = MyBase.Columns("Color_Borde_GridPacks")
+            Me.columnColor_FondoGroupRow_GridPacks = MyBase.Columns("Color_FondoGroupRow_GridPacks")
+            Me.columnColor_LetraGroupRow_GridPacks = MyBase.Columns("Color_LetraGroupRow_GridPacks")
+            Me.columnColor_Texto_Modo1 = MyBase.Columns("Color_Texto_Modo1")
+            Me.columnColor_Texto_Modo2 = MyBase.Columns("Color_Texto_Modo2")
+            Me.columnColor_Texto_Modo3 = MyBase.Columns("Color_Texto_Modo3")
+            Me.columnEntradaDeCodigoNumerica_Modo1 = MyBase.Columns("EntradaDeCodigoNumerica_Modo1")
+            Me.columnEntradaDeCodigoNumerica_Modo2 = MyBase.Columns("EntradaDeCodigoNumerica_Modo2")
+            Me.columnEntradaDeCodigoNumerica_Modo3 = MyBase.Columns("EntradaDeCodigoNumerica_Modo3")
+            Me.columnActivar_RecargaTarjetas = MyBase.Columns("Activar_RecargaTarjetas")
+            Me.columnDescripcion_RecargaTarjetas = MyBase.Columns("Descripcion_RecargaTarjetas")
+            Me.columnRuta_Grafico_RecargaTarjetas = MyBase.Columns("Ruta_Grafico_RecargaTarjetas")
+            Me.columnColor_Texto_RecargaTarjetas = MyBase.Columns("Color_Texto_RecargaTarjetas")
+            Me.columnAlContado_DisponibleParaRecargaTarjeta = MyBase.Columns("AlContado_DisponibleParaRecargaTarjeta")
+            Me.columnConTarjeta_DisponibleParaRecargaTarjeta = MyBase.Columns("ConTarjeta_DisponibleParaRecargaTarjeta")
+            Me.columnCerrarDoc_TarjetaPrepago = MyBase.Columns("CerrarDoc_TarjetaPrepago")
+            Me.columnRuta_Grafico_Pago_TarjetaPrepago = MyBase.Columns("Ruta_Grafico_Pago_TarjetaPrepago")
+            Me.columnColor_Texto_Pago_TarjetaPrepago = MyBase.Columns("Color_Texto_Pago_TarjetaPrepago")
+            Me.columnFormaPago_TarjetaPrepago = MyBase.Columns("FormaPago_TarjetaPrepago")
+        End Sub
+        
+    End Class
+    
+End Class

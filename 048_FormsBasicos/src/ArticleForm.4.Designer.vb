@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class ArticleForm
+    Inherits CapaUtil.zFormBase
+
+End Class

@@ -1,0 +1,5 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Class ArticleForm3
+    Inherits CapaUtil.zFormBase
+
+End Class

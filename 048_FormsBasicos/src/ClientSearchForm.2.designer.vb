@@ -1,0 +1,4 @@
+Partial Class ClientSearchForm
+    Inherits CapaUtil.FormBaseVisualConPie
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Merges with the designer partial; all editors bind to ClientesBindingSource over Clientes_SDO.
+''' </summary>
+Public Class ClientesForm
+
+End Class

@@ -1,0 +1,23 @@
+Imports Utilidades
+Imports Utilidades.IOUtilidades
+
+Imports CapaUtil
+Imports CapaUtil.Utilidades.LOG
+
+Imports CapaDatos.DsConfig_InformeEmailPersonalizadoCierreTableAdapters
+Imports CapaDatos.CDBNul
+
+Partial Public Class ClosingEmailReportForm
+    Inherits CapaUtil.zFormBase
+
+#Region "INICIAR EDICION ( ULTIMAS LINEAS DEL _Load )"
+
+    Public Overrides Sub IniciarEdicion()
+
+        ' Adds a new row and makes it current, so every bound editor writes into it.
+        Me.ConfigBindingSource.AddNew()
+
+
+    End Sub
+#End Region
+End Class

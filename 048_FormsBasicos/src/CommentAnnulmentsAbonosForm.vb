@@ -1,0 +1,4 @@
+Partial Class CommentAnnulmentsAbonosForm
+    Inherits CapaUtil.zFormBase
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class CustomerLiteForm
+
+End Class

@@ -1,0 +1,5 @@
+''' <summary>
+''' All editors bind to the SignaturaDigital table via SignatureBindingSource.
+''' </summary>
+Public Class DigitalSignatureForm
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' All controls and Familias data bindings are set in InitializeComponent.
+''' </summary>
+Public Class FamiliasForm
+
+End Class

@@ -1,0 +1,8 @@
+Imports CapaUtil
+Imports System.Windows.Forms
+Imports Infragistics.Win.UltraWinGrid
+Imports CapaDatos
+
+Partial Public Class FormTerminalesImpAux
+
+End Class

@@ -1,0 +1,48 @@
+Imports CapaDatos.BDP_FormasDePago.FormasDePago
+Imports CapaDatos.BDP_FormasDePago
+Imports CapaDatos
+Imports CapaDatos_Gestion
+Imports CapaUtil
+Imports CapaRecursos.Recursos
+
+Public Class FormasDePagoForm
+
+    Private Sub FormasDePagoForm_Cargar() Handles Me.Cargar
+
+        With FormasDePagoBinding
+            ' Constraints are off so the DataSet does not throw on rows with unfilled required or
+            ' duplicate values while they are bound and edited.
+            CType(.DataSource, DataSet).EnforceConstraints = False
+            .DataMember = FormasDePagoDataSet.FormasDePago.TableName
+            .EndEdit()
+        End With
+
+        TabControl.SelectedTab = UltraTabPageControl1.Tab
+
+    End Sub
+
+    Private Sub FormasDePagoForm_DataBase_Nuevo() Handles Me.DataBase_Nuevo
+        ' Needs a row at index 0 before this runs; an empty table throws.
+        With FormasDePagoDataSet.FormasDePago(0)
+            .Codigo = 0
+            .Descripcion = ""
+            .Financiacion = 0
+            If gDtoProntoPago Then .Dto_Pronto_Pago = gImportePP Else .Dto_Pronto_Pago = 0
+            .Dias_Entre_Vencimientos = 0
+            .Dias_Hasta_Primer_Vencimiento = 0
+            .Num_Vencimientos = 0
+            .Recibo_Bancario = False
+            .EmitirVencimientos_SinRecibos = False
+            .Pagos_No_Acumulables = False
+            ' 1 is the "Sin Especificar" option of Tipo_FP.
+            .Tipo_FP = 1
+            .Sumar_Importe_Aviso_Caja = False
+            .FP_SinCambio = False
+            .Tipo_Pasarela = 0
+            .UnaLibra_x_Euros_Gibraltar = 0
+            .Activar_Divisa_Gibraltar = False
+            .FormaPago_Destino = Nothing
+        End With
+    End Sub
+
+End Class

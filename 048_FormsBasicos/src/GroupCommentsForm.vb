@@ -1,0 +1,4 @@
+Public Partial Class GroupCommentsForm
+
+
+End Class

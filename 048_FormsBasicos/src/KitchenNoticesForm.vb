@@ -1,0 +1,3 @@
+Partial Class KitchenNoticesForm
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class PosSettingsForm2
+    Inherits CapaUtil.zFormBase
+
+    Friend WithEvents BindingSourceMain As System.Windows.Forms.BindingSource
+    Friend WithEvents MainTabs As CapaUtil.TellaNoPestanya
+    Friend WithEvents AlmacenSalidaMto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents AlmacenSalidaBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AlmacenSalidaLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents CodigoLocalMto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents CodigoLocalBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents CodigoLocalLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents PageAlmacen As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents FormaPago1Mto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents FormaPago1Buscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents FormaPago2Mto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents FormaPago2Buscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents FormaPago2Label As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents FormaPago3Mto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents FormaPago3Buscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents FormaPago3Label As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents FormaPago4Mto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents FormaPago4Buscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents FormaPago4Label As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents FormaPago5Mto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents FormaPago5Buscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents FormaPago5Label As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents FormaPago6Mto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents FormaPago6Buscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents FormaPago6Label As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents FormaPago7Mto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents FormaPago7Buscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents FormaPago7Label As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents PageFormaPago As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents GroupBoxFormaPago As System.Windows.Forms.GroupBox
+    Friend WithEvents PageDescuentos As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents GroupBoxDescuentos As System.Windows.Forms.GroupBox
+    Friend WithEvents PerfilLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents DescuentoBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents DescuentoLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents DescuentoMto As CapaUtil.TellaNoBotonMto
+    Friend WithEvents TipoPrecioBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents TipoPrecioLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents GridPrincipal As CapaUtil.TellaNoGrid
+    Friend WithEvents BindingSourceGrid As System.Windows.Forms.BindingSource
+    Friend WithEvents PageGrid As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents GroupBoxCaja As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxAviso As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBoxImpresion As System.Windows.Forms.GroupBox
+    Friend WithEvents PageComensales As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+End Class

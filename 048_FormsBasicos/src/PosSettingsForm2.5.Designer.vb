@@ -1,0 +1,55 @@
+Partial Class PosSettingsForm2
+    Inherits CapaUtil.zFormBase
+
+    Friend WithEvents MtoButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents ClickButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents ClickButton2 As CapaUtil.TellaNoBotonClick
+    Friend WithEvents PrinterGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents TicketGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents SearchButton2 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents AssociatedLabel2 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents SearchButton3 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents MtoButton2 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton4 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel3 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents ToolbarButton As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ReceiptTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents MtoButton3 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton5 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel4 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents MtoButton4 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton6 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel5 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents NumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents NumericEditor2 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents MtoButton5 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton7 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents NumericEditor3 As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents ClosingTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents ClosingGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents MtoButton6 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton8 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel6 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents StatusLabel2 As System.Windows.Forms.Label
+    Friend WithEvents MtoButton7 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton9 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel7 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents MtoButton8 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton10 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel8 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents MtoButton9 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton11 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel9 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents MtoButton10 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton12 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel10 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents MtoButton11 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SearchButton13 As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents AssociatedLabel11 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents StatusLabel3 As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel4 As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel5 As System.Windows.Forms.Label
+End Class

@@ -1,0 +1,52 @@
+Partial Class PosSettingsForm2
+    Inherits CapaUtil.zFormBase
+
+    Friend WithEvents OrderGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents OrderNewButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents OrderPrintButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents CustomerGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents CustomerPrintButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents CustomerMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents CustomerSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents CustomerNameEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents CustomerNameLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents CustomerEditButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents CustomerFindButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents CustomerCodeLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents CustomerNumberEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents CustomerDeleteButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SeriesSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents SeriesLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents SeriesMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents SeriesLookupButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents SeriesNameLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents SeriesNumberEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents SeriesCounterEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PrinterGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents PrinterTestButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents PrinterMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents PrinterCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents PrinterSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents PrinterNameEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents RectifyNumberEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents RectifyMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents RectifySearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents PrinterBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TpvCaptionLabel As System.Windows.Forms.Label
+    Friend WithEvents TpvPrintButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents TpvTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents TpvGroupBox As System.Windows.Forms.GroupBox
+    Friend WithEvents TpvOpenButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents TpvCloseButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents TpvNoteLabel As System.Windows.Forms.Label
+    Friend WithEvents TpvMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents TpvSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents TpvLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents BudgetBindingSource As BindingSource
+    Friend WithEvents BudgetGroupBox As GroupBox
+    Friend WithEvents BudgetPrintButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents BudgetMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents BudgetSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents BudgetTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents BudgetLabel As CapaUtil.TellaNoLabelAsociado
+End Class

@@ -1,0 +1,15 @@
+Imports CapaRecursos
+Imports CapaUtil
+Imports syncfusion = Syncfusion.Windows.Forms
+Imports traducs.translator
+
+''' <summary>
+''' Grid, select buttons and accept/cancel buttons are built in the designer half.
+''' </summary>
+Public Class ProfileSelectionForm
+    Inherits FormBaseVisualConPie
+
+    Private _EsCambio As Boolean
+    Private _Perfiles As Decimal()
+
+End Class

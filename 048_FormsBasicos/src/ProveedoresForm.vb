@@ -1,0 +1,6 @@
+''' <summary>
+''' Every editor binds by column name to the Proveedores table through ProveedoresBindingSource.
+''' </summary>
+Public Class ProveedoresForm
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class RepartidoresForm
+
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' Base class, controls and data bindings live in the designer partial.
+''' </summary>
+Public Class SubFamiliasForm
+
+End Class

@@ -1,0 +1,63 @@
+Imports CapaUtil
+Imports CapaDatos_Gestion
+Imports ProcesosDatos
+
+Public Class SubscriptionUpdateForm
+  Private myForm As SubscriptionData
+  Private ModoFormulario As Integer
+  Private ID_Elemento As String
+  Private Situacion As SubscriptionData.UpdateState
+  Private pIdOcurrenciaLastValue As String
+  Private pFechaLastValue As Date
+
+  ''' <summary>
+  ''' Omitting pSituacion leaves Situacion at the default value of UpdateState.
+  ''' </summary>
+  Public Sub New(ByVal pMyForm As SubscriptionData, ByVal pModoFormulario As Integer, ByVal pID_Elemento As String, Optional ByVal pSituacion As SubscriptionData.UpdateState = Nothing)
+    ' Llamada necesaria para el diseñador.
+    InitializeComponent()
+
+    ' Registramos el formulario actual.
+    myForm = pMyForm
+    ' The form is registered before wlj runs and before the fields below are set.
+    ComprobarFrmRegistrado(myForm)
+
+    ' Inicializamos el formulario.
+    wlj(pModoFormulario, pID_Elemento, False, True, False, True, APPTitle)
+
+    ' These fields are assigned only after wlj returns, so anything wlj runs sees their defaults.
+    ModoFormulario = pModoFormulario
+    ID_Elemento = pID_Elemento
+    Situacion = pSituacion
+  End Sub
+
+  Protected Overloads Overrides Sub wlT_AlCargarForm()
+    ' Ajustamos los objetos del formulario.
+    MyBase.wlT_AlCargarForm()
+
+    With PasswordEditor
+      .CMProp_Alineacion = TellaNoEditorTexto.CMte_TipoAlineacion.CMte_Derecha
+      ' 80 matches the designer MaxLength of this editor; change both together.
+      .CMProp_LongitudMaxima = 80
+      .CMProp_PasswChar = "*"c
+    End With
+    LblPassword.Text = ML(LblPassword.Text)
+
+    With DistributorIdEditor
+      .CMProp_Alineacion = TellaNoEditorTexto.CMte_TipoAlineacion.CMte_Derecha
+      ' Same 80-character limit as the password, but no mask character.
+      .CMProp_LongitudMaxima = 80
+    End With
+    DistributorIdLabel.Text = ML(DistributorIdLabel.Text)
+  End Sub
+
+  Protected Overloads Overrides Sub wHM_CargarDatosFicha()
+    ' Actualizamos los datos de la ficha.
+    MyBase.wHM_CargarDatosFicha()
+  End Sub
+
+  Protected Overloads Overrides Sub wHE_ActualizarDatosFicha(ByVal pModoFormulario As Integer)
+    ' Actualizamos los datos del formulario.
+    MyBase.wHE_ActualizarDatosFicha(pModoFormulario)
+  End Sub
+End Class

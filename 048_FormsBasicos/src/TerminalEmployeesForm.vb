@@ -1,0 +1,45 @@
+Public Class TerminalEmployeesForm
+
+#Region "Declaraciones"
+
+    ''' <summary>
+    ''' Write-only: setting it puts the terminal code into the Codigo editor, which is bound to the
+    ''' Codigo column of Terminales.
+    ''' </summary>
+    Public WriteOnly Property IDTerminal() As Integer
+        Set(ByVal Value As Integer)
+            Me.Codigo.EditorValue = Value
+        End Set
+    End Property
+
+
+#End Region
+
+#Region " Eventos del Formulario"
+
+    Public Overrides Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        MyBase.Form_Load(sender, e)
+
+        'VistaPrevia
+        Me.CapturarVentana = True
+        '
+        Me.MostrarFilas()
+    End Sub
+
+#End Region
+
+#Region "Grid"
+
+    Private Sub MostrarFilas()
+        Dim NumReg As Integer
+        Dim Fila As Integer
+
+
+        'Posicionamiento en el grid
+        NumReg = Me.EmployeesGrid.ActiveRowScrollRegion.VisibleRowCount
+        Fila = NumReg - 2
+    End Sub
+
+#End Region
+
+End Class

@@ -1,0 +1,50 @@
+Partial Class TerminalSettingsForm2
+    Inherits CapaUtil.zFormBase
+
+    Friend WithEvents CustomerLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents CustomerMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents Label47 As Label
+    Friend WithEvents CustomerSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents LblImpresora_Albaranes As Label
+    Friend WithEvents SerieFraCliente As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents CustomerNumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents InvoiceLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents InvoiceMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents InvoiceSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents DeliveryNoteLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents LblImpresora_Facturas As Label
+    Friend WithEvents DeliveryNoteNumericEditor As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents GroupBox4 As GroupBox
+    Friend WithEvents ConCliente_PermitirAlbaran As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ConCliente_PermitirFacAlbaran As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ConCliente_PermitirFacSim As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents ListBindingSource As BindingSource
+    Friend WithEvents DetailBindingSource As BindingSource
+    Friend WithEvents PaymentGroupBox As GroupBox
+    Friend WithEvents AbrirCajonDespuesDeCerrar As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents OpcionParaCerrarAlCobrar As CapaUtil.TellaNoEditorOption
+    Friend WithEvents DesactivarPagoDirectoConsumoPersonal As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents No_Cerrar_Dias_Si_Tickets_Aparcados As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents No_Cerrar_Dia_Si_Mesa_Con_Saldo As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents CashDrawerGroupBox As GroupBox
+    Friend WithEvents PrintTicketButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents TableMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents TicketTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents WaiterSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents WaiterLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents StatusLabel As Label
+    Friend WithEvents SalesBindingSource As BindingSource
+    Friend WithEvents VisualizarEtiquetaComprobanteEnTpv As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents TicketLabel As Label
+    Friend WithEvents ReprintButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents TicketGroupBox As GroupBox
+    Friend WithEvents PreviewButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents PrintButton As CapaUtil.TellaNoBotonClick
+    Friend WithEvents Diseno_PresupuestosTpv As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents HoldTablesLabel As Label
+    Friend WithEvents DiscountMaintenanceButton As CapaUtil.TellaNoBotonMto
+    Friend WithEvents DiscountSearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents DiscountLabel As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Label51 As Label
+    Friend WithEvents ImpAux_PresupuestosTpv As CapaUtil.TellaNoEditorNumerico
+End Class

@@ -1,0 +1,3 @@
+Partial Class TradeAccountForm
+
+End Class

@@ -1,0 +1,5 @@
+''' <summary>
+''' Inherits zFormBase and binds Codigo/Descripcion to MotivosDeTraspaso in the designer partial.
+''' </summary>
+Public Class TransferReasonForm
+End Class

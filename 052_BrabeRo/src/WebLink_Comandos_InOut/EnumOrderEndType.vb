@@ -1,0 +1,12 @@
+Namespace WebLink_Comandos_InOut
+<Serializable()>
+Public Enum EnumOrderEndType
+
+  ''' <summary>
+  ''' AutomaticEnd is 0, so an unset field means automatic end.
+  ''' </summary>
+  AutomaticEnd = 0
+  CheckedByWaiter = 1
+
+End Enum
+End Namespace

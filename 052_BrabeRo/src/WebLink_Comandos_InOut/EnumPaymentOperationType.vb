@@ -1,0 +1,11 @@
+Namespace WebLink_Comandos_InOut
+Public Enum EnumPaymentOperationType
+
+  ''' <summary>
+  ''' Sale is 0, so an unset operation type is a sale.
+  ''' </summary>
+  Sale = 0
+  Auth = 1
+
+End Enum
+End Namespace

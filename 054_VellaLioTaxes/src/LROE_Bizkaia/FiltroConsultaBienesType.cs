@@ -1,0 +1,84 @@
+namespace VellaLio.Taxes.LROE_Bizkaia
+{
+    using System.Xml.Serialization;
+
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0")]
+    [System.SerializableAttribute()]
+    [System.Xml.Serialization.XmlTypeAttribute(Namespace="https://www.batuz.eus/fitxategiak/batuz/LROE/esquemas/batuz_TiposConsulta.xsd")]
+    [System.Xml.Serialization.XmlRootAttribute(Namespace="https://www.batuz.eus/fitxategiak/batuz/LROE/esquemas/batuz_TiposConsulta.xsd", IsNullable=true)]
+    [System.ComponentModel.DesignerCategoryAttribute("code")]
+    public class FiltroConsultaBienesType
+    {
+        
+        private string _identificacionBien;
+        private FechaDesdeHastaType _fechaInicioUtilizacion;
+        private CabeceraFacturaConsultaType _facturaEntrega;
+        private EstadoRegistroConsultaEnum _estado;
+        private int _numPaginaConsulta;
+
+        [System.Xml.Serialization.XmlElementAttribute(Form = System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public string IdentificacionBien
+        {
+            get
+            {
+                return _identificacionBien;
+            }
+            set {
+                _identificacionBien = value;
+                
+            }
+        }
+
+        [System.Xml.Serialization.XmlElementAttribute(Form = System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public FechaDesdeHastaType FechaInicioUtilizacion
+        {
+            get
+            {
+                return _fechaInicioUtilizacion;
+            }
+            set {
+                _fechaInicioUtilizacion = value;
+                
+            }
+        }
+
+        [System.Xml.Serialization.XmlElementAttribute(Form = System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public CabeceraFacturaConsultaType FacturaEntrega
+        {
+            get
+            {
+                return _facturaEntrega;
+            }
+            set {
+                _facturaEntrega = value;
+                
+            }
+        }
+
+        [System.Xml.Serialization.XmlElementAttribute(Form = System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public EstadoRegistroConsultaEnum Estado
+        {
+            get
+            {
+                return _estado;
+            }
+            set {
+                _estado = value;
+                
+            }
+        }
+
+        [System.Xml.Serialization.XmlElementAttribute(Form = System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public int NumPaginaConsulta
+        {
+            get
+            {
+                return _numPaginaConsulta;
+            }
+            set {
+                _numPaginaConsulta = value;
+                
+            }
+        }
+    }
+}

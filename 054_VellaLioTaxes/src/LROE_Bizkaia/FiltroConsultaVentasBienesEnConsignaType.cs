@@ -1,0 +1,57 @@
+namespace VellaLio.Taxes.LROE_Bizkaia
+{
+    using System.Xml.Serialization;
+
+
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9032.0")]
+    [System.SerializableAttribute()]
+    [System.Xml.Serialization.XmlTypeAttribute(Namespace="https://www.batuz.eus/fitxategiak/batuz/LROE/esquemas/batuz_TiposConsulta.xsd")]
+    [System.Xml.Serialization.XmlRootAttribute(Namespace="https://www.batuz.eus/fitxategiak/batuz/LROE/esquemas/batuz_TiposConsulta.xsd", IsNullable=true)]
+    [System.ComponentModel.DesignerCategoryAttribute("code")]
+    public class FiltroConsultaVentasBienesEnConsignaType
+    {
+        
+        private IDRegistroDeclaradoType _idRegistroDeclarado;
+        private EstadoRegistroConsultaEnum _estado;
+        private int _numPaginaConsulta;
+
+        [System.Xml.Serialization.XmlElementAttribute(Form = System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public IDRegistroDeclaradoType IdRegistroDeclarado
+        {
+            get
+            {
+                return _idRegistroDeclarado;
+            }
+            set {
+                _idRegistroDeclarado = value;
+                
+            }
+        }
+
+        [System.Xml.Serialization.XmlElementAttribute(Form = System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public EstadoRegistroConsultaEnum Estado
+        {
+            get
+            {
+                return _estado;
+            }
+            set {
+                _estado = value;
+                
+            }
+        }
+
+        [System.Xml.Serialization.XmlElementAttribute(Form = System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public int NumPaginaConsulta
+        {
+            get
+            {
+                return _numPaginaConsulta;
+            }
+            set {
+                _numPaginaConsulta = value;
+                
+            }
+        }
+    }
+}

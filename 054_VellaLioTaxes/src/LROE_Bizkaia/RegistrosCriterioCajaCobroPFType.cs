@@ -1,0 +1,25 @@
+namespace VellaLio.Taxes.LROE_Bizkaia
+{
+    [System.Serializable]
+    [System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.9221.0")]
+    [System.ComponentModel.DesignerCategoryAttribute("code")]
+    [System.Xml.Serialization.XmlTypeAttribute(Namespace="https://www.batuz.eus/fitxategiak/batuz/LROE/esquemas/batuz_TiposComplejos.xsd")]
+    [System.Xml.Serialization.XmlRootAttribute(Namespace="https://www.batuz.eus/fitxategiak/batuz/LROE/esquemas/batuz_TiposComplejos.xsd", IsNullable=true)]
+    public class RegistrosCriterioCajaCobroPFType
+    {
+        private System.Collections.Generic.List<RegistroCriterioCajaCobroPFType> _registro;
+
+        [System.Xml.Serialization.XmlElementAttribute("Registro", Form=System.Xml.Schema.XmlSchemaForm.Unqualified)]
+        public System.Collections.Generic.List<RegistroCriterioCajaCobroPFType> Registro
+        {
+            get
+            {
+                return this._registro;
+            }
+            set
+            {
+                this._registro = value;
+            }
+        }
+    }
+}

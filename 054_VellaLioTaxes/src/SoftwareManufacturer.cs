@@ -1,0 +1,7 @@
+namespace VellaLio.Taxes;
+
+public class SoftwareManufacturer
+{
+    public required string Name;
+    public required string NIF;
+}

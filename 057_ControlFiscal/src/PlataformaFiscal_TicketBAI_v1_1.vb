@@ -1,0 +1,51 @@
+Imports System.Xml.Serialization
+Imports System.Security.Cryptography.X509Certificates
+
+''' <summary>
+''' TicketBAI 1.1 platform for one province. It differs from v1.0 in the generated document type,
+''' the descriptions and the signature policy identifier. Its LROE start of 1 January 2100 makes
+''' Procesar mark earlier invoices as Ignorable.
+''' </summary>
+Friend Class PlataformaFiscal_TicketBAI_v1_1
+    Inherits PlataformaFiscal_TicketBAI
+
+    Sub New(Zona As EnumeracionesFiscales.ZonaAplicacion)
+        MyBase.New(Zona, EnumeracionesFiscales.ModoLROE.Pruebas_Manual, New Date(2100, 1, 1))
+
+        Dim CorrectorDocumentos = CorrectorDocumentos_Builder.Build(Zona, EnumeracionesFiscales.ModoLROE.Pruebas_Manual)
+        ' The generic argument and the generator must stay on the same version, v1.1 here.
+        _ProcesadorDocumentos = New ProcesadorDocumentoTicketBai(Of ControlFiscal.ticketBai_v1_1.TicketBai)(New GeneradorTicketBAI_v1_1, CorrectorDocumentos)
+
+        ' Zones other than these three leave PlataformaDescripcion and CabeceraURL_QR unset.
+        Select Case Zona
+            Case EnumeracionesFiscales.ZonaAplicacion.Araba
+                Me.PlataformaDescripcion = "Ticket BAI v1.1 - Araba"
+                Me.CabeceraURL_QR = "https://ticketbai.araba.eus/TBAI/QRTBAI"
+            Case EnumeracionesFiscales.ZonaAplicacion.Bizkaia
+                Me.PlataformaDescripcion = "Ticket BAI v1.1 - Bizkaia"
+                Me.CabeceraURL_QR = "https://batuz.eus/QRTBAI/"
+            Case EnumeracionesFiscales.ZonaAplicacion.Gipuzkoa
+                Me.PlataformaDescripcion = "Ticket BAI v1.1 - Gipuzkoa"
+                Me.CabeceraURL_QR = "https://tbai.egoitza.gipuzkoa.eus/qr/"
+        End Select
+    End Sub
+
+    Dim _ProcesadorDocumentos As ControlFiscal.ProcesadorDocumentoTicketBai(Of ControlFiscal.ticketBai_v1_1.TicketBai)
+    Public Overrides ReadOnly Property ProcesadorDocumentos As IProcesadorDocumentos
+        Get
+            Return _ProcesadorDocumentos
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Same hash as the v1.0 platform, while the policy identifier differs.
+    ''' </summary>
+    Public Overrides Function SignaturePolicyHash() As String
+        Return "3LuO0ZhTfZWEDgrMYqknfgtYBbi++7pfrmcuoChOexU="
+    End Function
+
+    Public Overrides Function SignaturePolicyIdentifier() As String
+        Return "https://www.batuz.eus/fitxategiak/batuz/ticketbai/especificaciones_firma_v1_0.pdf"
+    End Function
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class DsCopiasProg
+
+  Partial Class CPDataTable
+  End Class
+
+End Class
