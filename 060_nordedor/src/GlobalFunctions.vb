@@ -196,7 +196,7 @@ Public Class GlobalFunctions
     Public Function DecryptData(ByVal encryptedtext As String) As String
         'decodifica texto
         'converte para format array do crypto
-        Dim encryptedtextbytes As Byte() = Convert.FromBase64String(encryptedtext)
+        Dim encryptedtextbytes As Byte() = System.Convert.FromBase64String(encryptedtext)
         Dim ms As MemoryStream = New MemoryStream()
         Dim decstream As CryptoStream = New CryptoStream(ms, TripleDes.CreateDecryptor(), CryptoStreamMode.Write)
         decstream.Write(encryptedtextbytes, 0, encryptedtextbytes.Length)
@@ -253,7 +253,7 @@ Public Class GlobalFunctions
         ' Returns -1 for non-numeric input, so it cannot be told apart from a real -1.
         Dim Returned As Integer = -1
         If IsNumeric(resultStr) Then
-            Returned = Convert.ToInt32(resultStr)
+            Returned = System.Convert.ToInt32(resultStr)
         End If
         Return Returned
     End Function
@@ -261,7 +261,7 @@ Public Class GlobalFunctions
     Public Function toDouble(ByVal resultStr As String) As Double
         Dim Returned As Double = -1
         If IsNumeric(resultStr) Then
-            Returned = Convert.ToDouble(resultStr)
+            Returned = System.Convert.ToDouble(resultStr)
         End If
         Return Returned
     End Function

@@ -119,4 +119,27 @@ Module GlobalVariables
 
 #End Region
 
+    ''' <summary>
+    ''' These GUIDs must match the ComClass attributes; GFuncCid is the same as the one on
+    ''' GlobalFunctions.
+    ''' </summary>
+    Public DisplayCid = "6015D486-F4E8-3AA5-87A6-377D8D989B80"
+    Public MelreliaListCid = "CB3E04DD-A3F8-3CE2-980D-4EB07A49C964"
+    Public GFuncCid = "85C0EA5B-F6B5-3570-A1C0-B4B62E261264"
+
+
+    'waiting responses
+    Public waitingAnswer_id As Integer = 0
+    ''' <summary>
+    ''' Used by Send_Message: codes holds the questions still waiting, and answers holds the
+    ''' replies, keyed by the same code.
+    ''' </summary>
+    Public waitingAnswer_codes As New Hashtable
+    Public waitingAnswer_answers As New Hashtable
+
+    Public txtixverention_timer As Integer = 5000  '5 seconds
+    Public maxNumberOfCycles As Integer = 200 ' max num of cycles to go trhough in scale when listener thread active
+    Public enc_key As String = "ENCRYPTION_KEY_PLACEHOLDER"
+    Public is_listening As Integer = 0
+
 End Module

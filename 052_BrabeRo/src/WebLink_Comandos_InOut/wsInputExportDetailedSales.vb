@@ -1,0 +1,20 @@
+Namespace WebLink_Comandos_InOut
+<Serializable>
+Public Class wsInputExportDetailedSales
+  Public Property StartDate As Date
+  Public Property EndDate As Date
+  Public Property CodigoPlantilla As Integer
+End Class
+
+<Serializable>
+Public Class DetailedSale
+End Class
+
+<Serializable>
+Public Class POSSerie
+End Class
+
+<Serializable>
+Public Class CommentsProfile
+End Class
+End Namespace
