@@ -1,0 +1,136 @@
+using System;
+using System.IO;
+using System.Linq;
+using System.Net;
+using System.Net.Sockets;
+using System.Text;
+using System.Threading;
+using Com.Fenvivia.Danube.Systemcenteragent.Protobuf;
+using GALVONIA.Ethernet;
+using ProtoBuf;
+using Xunit;
+
+namespace Backend.Tests
+{
+    public class GalvoniaTests
+    {
+        private const int TimeoutMs = 5000;
+
+        // The handheld's system-center messages travel length-prefixed (Base128), as the device API model sends them.
+        [Fact]
+        public void ProtobufRequestAndResponseRoundTrip()
+        {
+            var stream = new MemoryStream();
+            Serializer.SerializeWithLengthPrefix(stream, new SetDateTimeRequest { UnixTimestamp = 1767225600L, TimezoneCode = "Europe/Madrid" }, PrefixStyle.Base128);
+            var response = new GetPairedBtDevicesResponse();
+            response.BtDevice.Add(new PairedBtDevice { BtAddr = "00:11:22:33:44:55", FriendlyName = "Printer" });
+            response.BtDevice.Add(new PairedBtDevice { BtAddr = "66:77:88:99:AA:BB", FriendlyName = "" });
+            Serializer.SerializeWithLengthPrefix(stream, response, PrefixStyle.Base128);
+
+            stream.Position = 0;
+            var request = Serializer.DeserializeWithLengthPrefix<SetDateTimeRequest>(stream, PrefixStyle.Base128);
+            Assert.Equal(1767225600L, request.UnixTimestamp);
+            Assert.Equal("Europe/Madrid", request.TimezoneCode);
+            var back = Serializer.DeserializeWithLengthPrefix<GetPairedBtDevicesResponse>(stream, PrefixStyle.Base128);
+
+            Assert.Equal(2, back.BtDevice.Count);
+            Assert.Equal("00:11:22:33:44:55", back.BtDevice[0].BtAddr);
+            Assert.Equal("Printer", back.BtDevice[0].FriendlyName);
+            Assert.Equal("66:77:88:99:AA:BB", back.BtDevice[1].BtAddr);
+            Assert.Equal(stream.Length, stream.Position);
+        }
+
+        // A device says HELLO_HOST over UDP, the host answers HELLO_CLIENT, the device says GO with its TCP port,
+        // the host connects there and both exchange framed Hermes data (4-byte header) over that TCP link.
+        [Fact]
+        public void EthernetHostAndDeviceExchangeDataOverLoopback()
+        {
+            int hostPort;
+            using (var probe = new UdpClient(new IPEndPoint(IPAddress.Loopback, 0)))
+                hostPort = ((IPEndPoint)probe.Client.LocalEndPoint).Port;
+            var hostEndPoint = new IPEndPoint(IPAddress.Loopback, hostPort);
+
+            var host = new UdpEndpoint(hostEndPoint, "HOSTPC", Protocol.HERMES_TCP);
+            var connected = new ManualResetEventSlim();
+            var received = new ManualResetEventSlim();
+            ClientPacketReceivedEventArgs packet = null;
+            host.ClientConnected += (s, e) => connected.Set();
+            host.ReceivedClientPacket += (s, e) => { packet = e; received.Set(); };
+            host.Start();
+
+            var deviceTcp = new TcpListener(IPAddress.Loopback, 0);
+            deviceTcp.Start();
+            try
+            {
+                using (var deviceUdp = new UdpClient(new IPEndPoint(IPAddress.Loopback, 0)))
+                {
+                    deviceUdp.Client.ReceiveTimeout = TimeoutMs;
+                    SendText(deviceUdp, hostEndPoint, "HELLO_HOST\nName=DEV7\nProtocols=HERMESTCP\n\n");
+                    var from = new IPEndPoint(IPAddress.Any, 0);
+                    string hello = Encoding.ASCII.GetString(deviceUdp.Receive(ref from));
+                    Assert.Equal("HELLO_CLIENT\nName=HOSTPC\nProtocol=HERMESTCP\n\n", hello);
+
+                    int tcpPort = ((IPEndPoint)deviceTcp.LocalEndpoint).Port;
+                    SendText(deviceUdp, hostEndPoint, "GO\nProtocol=HERMESTCP\nPort=" + tcpPort + "\n\n");
+                    Assert.True(deviceTcp.Server.Poll(TimeoutMs * 1000, SelectMode.SelectRead), "host did not connect to the device");
+                    Assert.True(connected.Wait(TimeoutMs));
+
+                    using (var link = deviceTcp.AcceptTcpClient())
+                    {
+                        var net = link.GetStream();
+                        net.ReadTimeout = TimeoutMs;
+                        byte[] payload = { 0x10, 0x20, 0x30 };
+                        net.Write(new byte[] { 0x01, 0x00, 0x03, 0x00, 0x10, 0x20, 0x30 }, 0, 7);
+
+                        Assert.True(received.Wait(TimeoutMs), "host got no packet");
+                        Assert.Equal(Command.HERMES_DATA, packet.Command);
+                        Assert.Equal(payload, packet.Data.ToArray());
+                        Assert.Equal("DEV7", packet.Client.Name);
+
+                        packet.Client.Send(Command.HERMES_CLASSICINSTR, true, new byte[] { 0xAA, 0xBB });
+                        Assert.Equal(new byte[] { 0x02, 0x01, 0x02, 0x00, 0xAA, 0xBB }, ReadExactly(net, 6));
+                    }
+                }
+            }
+            finally
+            {
+                deviceTcp.Stop();
+                host.Close();
+            }
+        }
+
+        [Fact]
+        public void ProtocolHeaderReadsOptionsAndRejectsUnterminatedPackets()
+        {
+            byte[] packet = Encoding.ASCII.GetBytes("GO\nProtocol=HERMESTCP\nFlag\n\nrest");
+            var header = new UdpEndpoint.ProtocolHeader(packet, packet.Length);
+            Assert.Equal("GO", header.Command);
+            Assert.Equal("HERMESTCP", header.GetOptionValue("Protocol"));
+            Assert.Equal("", header.GetOptionValue("Flag"));
+            Assert.Null(header.GetOptionValue("Port"));
+            Assert.Equal(packet.Length - 4, header.HeaderSize);
+
+            byte[] cut = Encoding.ASCII.GetBytes("GO\nProtocol=HERMESTCP");
+            Assert.Throws<InvalidOperationException>(() => new UdpEndpoint.ProtocolHeader(cut, cut.Length));
+        }
+
+        private static void SendText(UdpClient udp, IPEndPoint to, string text)
+        {
+            byte[] data = Encoding.ASCII.GetBytes(text);
+            udp.Send(data, data.Length, to);
+        }
+
+        private static byte[] ReadExactly(Stream s, int count)
+        {
+            var buf = new byte[count];
+            int read = 0;
+            while (read < count)
+            {
+                int n = s.Read(buf, read, count - read);
+                if (n == 0) break;
+                read += n;
+            }
+            return buf.Take(read).ToArray();
+        }
+    }
+}
