@@ -1,3 +1,4 @@
+Namespace My.Resources
 '''<summary>
 '''  A strongly-typed resource class, for looking up localized strings, etc.
 '''</summary>
@@ -71,3 +72,4 @@ Friend Class ResourcesAvisoMenuGeneral
         End Get
     End Property
 End Class
+End Namespace

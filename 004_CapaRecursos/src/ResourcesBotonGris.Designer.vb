@@ -1,3 +1,4 @@
+Namespace My.Resources
 '''<summary>
 '''  A strongly-typed resource class, for looking up localized strings, etc.
 '''</summary>
@@ -331,3 +332,4 @@ Friend Class ResourcesBotonGris
         End Get
     End Property
 End Class
+End Namespace

@@ -1,3 +1,4 @@
+Namespace My.Resources
 '''<summary>
 '''  A strongly-typed resource class, for looking up localized strings, etc.
 '''</summary>
@@ -101,3 +102,4 @@ Friend Class ResourcesBotonMaximizarMinimizar
         End Get
     End Property
 End Class
+End Namespace

@@ -4,6 +4,7 @@ Option Explicit On
 Imports System
 
 
+Namespace My.Resources
 '''<summary>
 '''  Clase de recurso fuertemente tipado, para buscar cadenas traducidas, etc.
 '''</summary>
@@ -335,3 +336,4 @@ Friend Class ResourcesBotonNaranja
         End Get
     End Property
 End Class
+End Namespace
