@@ -206,20 +206,20 @@ Partial Public Class DsConfigComuPDF
         End Sub
 
         Public Overloads Function AddConfig_ComuPDFRow( _
-                    ByVal Codigo As Object,  _
+                    ByVal Codigo As Decimal,  _
                     ByVal Descripcion As String,  _
                     ByVal Usuario As String,  _
                     ByVal Password As String,  _
                     ByVal ServidorPOP3 As String,  _
-                    ByVal PuertoPOP3 As Object,  _
+                    ByVal PuertoPOP3 As Decimal,  _
                     ByVal ServidorSMTP As String,  _
-                    ByVal PuertoSMTP As Object,  _
+                    ByVal PuertoSMTP As Decimal,  _
                     ByVal Email As String,  _
-                    ByVal SmtpAut As Object,  _
+                    ByVal SmtpAut As Decimal,  _
                     ByVal UsuarioAut As String,  _
                     ByVal PasswordAut As String,  _
-                    ByVal TipoSeguridadEntrada As Object,  _
-                    ByVal TipoSeguridadSalida As Object) As Config_ComuPDFRow
+                    ByVal TipoSeguridadEntrada As Decimal,  _
+                    ByVal TipoSeguridadSalida As Decimal) As Config_ComuPDFRow
             Dim rowConfig_ComuPDFRow As Config_ComuPDFRow = CType(Me.NewRow,Config_ComuPDFRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion, Usuario, Password, ServidorPOP3, PuertoPOP3, ServidorSMTP, PuertoSMTP, Email, SmtpAut, UsuarioAut, PasswordAut, TipoSeguridadEntrada, TipoSeguridadSalida}
             rowConfig_ComuPDFRow.ItemArray = columnValuesArray
@@ -255,7 +255,7 @@ Partial Public Class DsConfigComuPDF
         End Sub
 
         Private Sub InitClass()
-            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
@@ -265,23 +265,23 @@ Partial Public Class DsConfigComuPDF
             MyBase.Columns.Add(Me.columnPassword)
             Me.columnServidorPOP3 = New Global.System.Data.DataColumn("ServidorPOP3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnServidorPOP3)
-            Me.columnPuertoPOP3 = New Global.System.Data.DataColumn("PuertoPOP3", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPuertoPOP3 = New Global.System.Data.DataColumn("PuertoPOP3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPuertoPOP3)
             Me.columnServidorSMTP = New Global.System.Data.DataColumn("ServidorSMTP", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnServidorSMTP)
-            Me.columnPuertoSMTP = New Global.System.Data.DataColumn("PuertoSMTP", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPuertoSMTP = New Global.System.Data.DataColumn("PuertoSMTP", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPuertoSMTP)
             Me.columnEmail = New Global.System.Data.DataColumn("Email", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEmail)
-            Me.columnSmtpAut = New Global.System.Data.DataColumn("SmtpAut", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSmtpAut = New Global.System.Data.DataColumn("SmtpAut", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSmtpAut)
             Me.columnUsuarioAut = New Global.System.Data.DataColumn("UsuarioAut", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUsuarioAut)
             Me.columnPasswordAut = New Global.System.Data.DataColumn("PasswordAut", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPasswordAut)
-            Me.columnTipoSeguridadEntrada = New Global.System.Data.DataColumn("TipoSeguridadEntrada", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipoSeguridadEntrada = New Global.System.Data.DataColumn("TipoSeguridadEntrada", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipoSeguridadEntrada)
-            Me.columnTipoSeguridadSalida = New Global.System.Data.DataColumn("TipoSeguridadSalida", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipoSeguridadSalida = New Global.System.Data.DataColumn("TipoSeguridadSalida", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipoSeguridadSalida)
         End Sub
 
@@ -331,10 +331,10 @@ Partial Public Class DsConfigComuPDF
             Me.tableConfig_ComuPDF = CType(Me.Table,Config_ComuPDFDataTable)
         End Sub
 
-        Public Property Codigo() As Object
+        Public Property Codigo() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ComuPDF.CodigoColumn),Object)
+                    Return CType(Me(Me.tableConfig_ComuPDF.CodigoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Config_ComuPDF' is DBNull.", e)
                 End Try
@@ -396,10 +396,10 @@ Partial Public Class DsConfigComuPDF
             End Set
         End Property
 
-        Public Property PuertoPOP3() As Object
+        Public Property PuertoPOP3() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ComuPDF.PuertoPOP3Column),Object)
+                    Return CType(Me(Me.tableConfig_ComuPDF.PuertoPOP3Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PuertoPOP3' in table 'Config_ComuPDF' is DBNull.", e)
                 End Try
@@ -422,10 +422,10 @@ Partial Public Class DsConfigComuPDF
             End Set
         End Property
 
-        Public Property PuertoSMTP() As Object
+        Public Property PuertoSMTP() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ComuPDF.PuertoSMTPColumn),Object)
+                    Return CType(Me(Me.tableConfig_ComuPDF.PuertoSMTPColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PuertoSMTP' in table 'Config_ComuPDF' is DBNull.", e)
                 End Try
@@ -448,10 +448,10 @@ Partial Public Class DsConfigComuPDF
             End Set
         End Property
 
-        Public Property SmtpAut() As Object
+        Public Property SmtpAut() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ComuPDF.SmtpAutColumn),Object)
+                    Return CType(Me(Me.tableConfig_ComuPDF.SmtpAutColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SmtpAut' in table 'Config_ComuPDF' is DBNull.", e)
                 End Try
@@ -487,10 +487,10 @@ Partial Public Class DsConfigComuPDF
             End Set
         End Property
 
-        Public Property TipoSeguridadEntrada() As Object
+        Public Property TipoSeguridadEntrada() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ComuPDF.TipoSeguridadEntradaColumn),Object)
+                    Return CType(Me(Me.tableConfig_ComuPDF.TipoSeguridadEntradaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TipoSeguridadEntrada' in table 'Config_ComuPDF' is DBNull.", e)
                 End Try
@@ -500,10 +500,10 @@ Partial Public Class DsConfigComuPDF
             End Set
         End Property
 
-        Public Property TipoSeguridadSalida() As Object
+        Public Property TipoSeguridadSalida() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ComuPDF.TipoSeguridadSalidaColumn),Object)
+                    Return CType(Me(Me.tableConfig_ComuPDF.TipoSeguridadSalidaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TipoSeguridadSalida' in table 'Config_ComuPDF' is DBNull.", e)
                 End Try

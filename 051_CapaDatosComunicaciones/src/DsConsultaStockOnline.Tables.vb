@@ -171,15 +171,15 @@ Partial Public Class DsConsultaStockOnline
         End Sub
 
         Public Overloads Function AddConfig_ConsultaStock_LineasRow( _
-                    ByVal Codigo As Object,  _
-                    ByVal Nlinea As Object,  _
+                    ByVal Codigo As Decimal,  _
+                    ByVal Nlinea As Decimal,  _
                     ByVal Local As String,  _
-                    ByVal Prioridad As Object,  _
+                    ByVal Prioridad As Decimal,  _
                     ByVal Ip As String,  _
                     ByVal InstanciaSQL As String,  _
                     ByVal Usuario As String,  _
                     ByVal Password As String,  _
-                    ByVal Multiempresa As Object) As Config_ConsultaStock_LineasRow
+                    ByVal Multiempresa As Decimal) As Config_ConsultaStock_LineasRow
             Dim rowConfig_ConsultaStock_LineasRow As Config_ConsultaStock_LineasRow = CType(Me.NewRow,Config_ConsultaStock_LineasRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Nlinea, Local, Prioridad, Ip, InstanciaSQL, Usuario, Password, Multiempresa}
             rowConfig_ConsultaStock_LineasRow.ItemArray = columnValuesArray
@@ -210,13 +210,13 @@ Partial Public Class DsConsultaStockOnline
         End Sub
 
         Private Sub InitClass()
-            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
-            Me.columnNlinea = New Global.System.Data.DataColumn("Nlinea", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNlinea = New Global.System.Data.DataColumn("Nlinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNlinea)
             Me.columnLocal = New Global.System.Data.DataColumn("Local", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLocal)
-            Me.columnPrioridad = New Global.System.Data.DataColumn("Prioridad", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPrioridad = New Global.System.Data.DataColumn("Prioridad", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrioridad)
             Me.columnIp = New Global.System.Data.DataColumn("Ip", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIp)
@@ -226,7 +226,7 @@ Partial Public Class DsConsultaStockOnline
             MyBase.Columns.Add(Me.columnUsuario)
             Me.columnPassword = New Global.System.Data.DataColumn("Password", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPassword)
-            Me.columnMultiempresa = New Global.System.Data.DataColumn("Multiempresa", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMultiempresa = New Global.System.Data.DataColumn("Multiempresa", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMultiempresa)
         End Sub
 
@@ -276,10 +276,10 @@ Partial Public Class DsConsultaStockOnline
             Me.tableConfig_ConsultaStock_Lineas = CType(Me.Table,Config_ConsultaStock_LineasDataTable)
         End Sub
 
-        Public Property Codigo() As Object
+        Public Property Codigo() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ConsultaStock_Lineas.CodigoColumn),Object)
+                    Return CType(Me(Me.tableConfig_ConsultaStock_Lineas.CodigoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Config_ConsultaStock_Lineas' is DBNull.", e)
                 End Try
@@ -289,10 +289,10 @@ Partial Public Class DsConsultaStockOnline
             End Set
         End Property
 
-        Public Property Nlinea() As Object
+        Public Property Nlinea() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ConsultaStock_Lineas.NlineaColumn),Object)
+                    Return CType(Me(Me.tableConfig_ConsultaStock_Lineas.NlineaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Nlinea' in table 'Config_ConsultaStock_Lineas' is DBNull.", e)
                 End Try
@@ -315,10 +315,10 @@ Partial Public Class DsConsultaStockOnline
             End Set
         End Property
 
-        Public Property Prioridad() As Object
+        Public Property Prioridad() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ConsultaStock_Lineas.PrioridadColumn),Object)
+                    Return CType(Me(Me.tableConfig_ConsultaStock_Lineas.PrioridadColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Prioridad' in table 'Config_ConsultaStock_Lineas' is DBNull.", e)
                 End Try
@@ -380,10 +380,10 @@ Partial Public Class DsConsultaStockOnline
             End Set
         End Property
 
-        Public Property Multiempresa() As Object
+        Public Property Multiempresa() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_ConsultaStock_Lineas.MultiempresaColumn),Object)
+                    Return CType(Me(Me.tableConfig_ConsultaStock_Lineas.MultiempresaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Multiempresa' in table 'Config_ConsultaStock_Lineas' is DBNull.", e)
                 End Try

@@ -227,7 +227,7 @@ Partial Public Class DsPlantillaTAC
         End Sub
 
         Public Overloads Function AddPlantillaTACRow( _
-                    ByVal Codigo As Object,  _
+                    ByVal Codigo As Decimal,  _
                     ByVal Descripcion As String,  _
                     ByVal Tipo As Short,  _
                     ByVal Ruta As String,  _
@@ -282,7 +282,7 @@ Partial Public Class DsPlantillaTAC
         End Sub
 
         Private Sub InitClass()
-            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Object), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
@@ -364,10 +364,10 @@ Partial Public Class DsPlantillaTAC
             Me.tablePlantillaTAC = CType(Me.Table,PlantillaTACDataTable)
         End Sub
 
-        Public Property Codigo() As Object
+        Public Property Codigo() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePlantillaTAC.CodigoColumn),Object)
+                    Return CType(Me(Me.tablePlantillaTAC.CodigoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'PlantillaTAC' is DBNull.", e)
                 End Try
