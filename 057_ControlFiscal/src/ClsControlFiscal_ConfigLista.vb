@@ -82,7 +82,7 @@ Public Class ClsControlFiscal_ConfigLista
                 ' SerieDeFactura is compared as given and case-sensitively. Entries are scanned in
                 ' list order, so a series listed under two terminals resolves to the first.
                 If ItemTerminal IsNot Nothing AndAlso ItemTerminal.ConfigUsuario IsNot Nothing AndAlso Not String.IsNullOrEmpty(ItemTerminal.ConfigUsuario.SeriesAdicionales) Then
-                    Dim SeriesAdicionales() As String = ItemTerminal.ConfigUsuario.SeriesAdicionales.Split(",", StringSplitOptions.RemoveEmptyEntries)
+                    Dim SeriesAdicionales() As String = ItemTerminal.ConfigUsuario.SeriesAdicionales.Split({","c}, StringSplitOptions.RemoveEmptyEntries)
 
                     If SeriesAdicionales Is Nothing Then Return ""
 

@@ -62,7 +62,7 @@ Public Module ConfigUsuarioUtils
         If (CI.PorcentajeIVA <> 0) Then
             ' Only a non-zero percentage is checked, so a zero rate keeps whatever exemption type
             ' it already had.
-            If (EnumeracionesFiscales.ModoDeIVA(CI.ExencionTipo) <> EnumeracionesFiscales.EnumModoIVA.NoAplica) Then
+            If (EnumeracionesFiscales.ModoDeIVA(CI.ExencionTipo) <> EnumeracionesFiscales.ModoOperacionIVA.SujetaNoExenta) Then
                 'Hay algo de exención incompatible con un porcentaje de IVA, así que se deja la exención como aplica IVA
                 CI.ExencionTipo = EnumeracionesFiscales.TipoOperacionIVA.T00_NoExentaSinInversionSujetoPasivo
                 CI.ExencionDescrip = EnumeracionesFiscales.Descripcion_OperacionIVA(CI.ExencionTipo)

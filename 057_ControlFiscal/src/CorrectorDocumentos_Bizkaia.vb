@@ -35,7 +35,7 @@ Public Class CorrectorDocumentos_Bizkaia
             Return ("Error: el fichero XML no existe")
         End If
 
-        XmlCorregido = Utilidades.XML.UtilsXML.LeerXmlDePath(PathXML)
+        XmlCorregido = UtilsXML.LeerXmlDePath(PathXML)
         If (XmlCorregido Is Nothing) Then
             Return ("Error: el fichero XML tiene errores")
         End If
@@ -62,25 +62,25 @@ Public Class CorrectorDocumentos_Bizkaia
         ' values from before the correction.
         Dim RFirmaOld As New ResultadoFirmaOld(RFirma)
 
-        Dim SerieXML As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "SerieFactura")
-        Dim NumeroXML As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NumFactura")
+        Dim SerieXML As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "SerieFactura")
+        Dim NumeroXML As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NumFactura")
 
         ' Series and number are compared as plain strings and must match the record exactly.
         If ((RFirma.Serie <> SerieXML) Or (RFirma.Numero <> NumeroXML)) Then
             Return ("Error: el XML no corresponde con la serie/numero original")
         End If
 
-        Dim CadFecha As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "FechaExpedicionFactura")
+        Dim CadFecha As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "FechaExpedicionFactura")
         If (CadFecha = "") Then
             Return ("Error: fecha no válida")
         End If
         Dim FechaFactura As Date = InfoGlobal.PlataformaFiscal.StringToFecha(CadFecha)
         RFirma.Fecha = FechaFactura
-        Dim NifEmisor As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NIF")
+        Dim NifEmisor As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NIF")
         If (NifEmisor = "") Then
             Return ("Error: NIF no encontrado")
         End If
-        Dim ImporteTotal As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "ImporteTotalFactura")
+        Dim ImporteTotal As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "ImporteTotalFactura")
         If (ImporteTotal = "") Then
             Return ("Error: TotalFactura no encontrado")
         End If
@@ -94,15 +94,15 @@ Public Class CorrectorDocumentos_Bizkaia
         End If
 
         'Vamos a eliminar las firmas
-        Dim NodoExpedicionFacturaAnt As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "FechaExpedicionFacturaAnterior")
+        Dim NodoExpedicionFacturaAnt As XmlNode = UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "FechaExpedicionFacturaAnterior")
         ' The chaining fields in the XML are overwritten with the record's values, so the signed
         ' document matches the local chain.
         If (NodoExpedicionFacturaAnt IsNot Nothing) Then NodoExpedicionFacturaAnt.InnerText = RFirma.AnteriorFecha
 
-        Dim NodoSignatureValueAnt As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "SignatureValueFirmaFacturaAnterior")
+        Dim NodoSignatureValueAnt As XmlNode = UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "SignatureValueFirmaFacturaAnterior")
         If (NodoSignatureValueAnt IsNot Nothing) Then NodoSignatureValueAnt.InnerText = RFirma.AnteriorFirma
 
-        Dim NodoSignature As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "ds:Signature")
+        Dim NodoSignature As XmlNode = UtilsXML.BuscarPrimerNodoXml(XmlCorregido, "ds:Signature")
         ' The old signature element is removed before signing, so the document carries only the
         ' new one.
         If (NodoSignature IsNot Nothing) Then NodoSignature.ParentNode.RemoveChild(NodoSignature)
@@ -120,7 +120,7 @@ Public Class CorrectorDocumentos_Bizkaia
             Return (String.Format("ERROR AL FIRMAR OBJETO TicketBAI: {0}", Firma.CadenaError))
         Else
             'RESULTADO CORRECTO
-            RFirma.DocumentoFirmadoZIP = Utilidades.CompresionCadenas.ZipString(Firma.DocumentoFirmado)
+            RFirma.DocumentoFirmadoZIP = CompresionCadenas.ZipString(Firma.DocumentoFirmado)
             ' Only the first 100 characters of the signature value are stored. That truncated
             ' value is the one used for the identifier.
             RFirma.Firma = CadenaLongitudMaxima(Firma.SignatureValue, 100)
@@ -169,13 +169,13 @@ Public Class CorrectorDocumentos_Bizkaia
 
         ' Only the first node named LicenciaTBAI, Nombre or Version is replaced. This relies on
         ' the software block holding the first element of each name in the document.
-        Dim NodoLicenciaTBAI As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(xmlDoc, "LicenciaTBAI")
+        Dim NodoLicenciaTBAI As XmlNode = UtilsXML.BuscarPrimerNodoXml(xmlDoc, "LicenciaTBAI")
         If (NodoLicenciaTBAI IsNot Nothing) Then NodoLicenciaTBAI.InnerText = InfoGlobal.InfoSoftware.Licencia
 
-        Dim NodoSWNombre As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(xmlDoc, "Nombre")
+        Dim NodoSWNombre As XmlNode = UtilsXML.BuscarPrimerNodoXml(xmlDoc, "Nombre")
         If (NodoSWNombre IsNot Nothing) Then NodoSWNombre.InnerText = InfoGlobal.InfoSoftware.Software_Nombre
 
-        Dim NodoSWVersion As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(xmlDoc, "Version")
+        Dim NodoSWVersion As XmlNode = UtilsXML.BuscarPrimerNodoXml(xmlDoc, "Version")
         If (NodoSWVersion IsNot Nothing) Then NodoSWVersion.InnerText = InfoGlobal.InfoSoftware.Software_Version
 
     End Sub

@@ -45,7 +45,7 @@ Public Class CorrectorDocumentos_Zuzendu
             Return ("Error: el fichero XML no existe")
         End If
 
-        XmlCorregido = Utilidades.XML.UtilsXML.LeerXmlDePath(PathXML)
+        XmlCorregido = UtilsXML.LeerXmlDePath(PathXML)
         If (XmlCorregido Is Nothing) Then
             Return ("Error: el fichero XML tiene errores")
         End If
@@ -76,24 +76,24 @@ Public Class CorrectorDocumentos_Zuzendu
         ' from before the correction.
         Dim RFirmaOld As New ResultadoFirmaOld(RFirma)
 
-        Dim SerieXML As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "SerieFactura")
-        Dim NumeroXML As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NumFactura")
+        Dim SerieXML As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "SerieFactura")
+        Dim NumeroXML As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NumFactura")
 
         If ((RFirma.Serie <> SerieXML) Or (RFirma.Numero <> NumeroXML)) Then
             Return ("Error: el XML no corresponde con la serie/numero original")
         End If
 
-        Dim CadFecha As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "FechaExpedicionFactura")
+        Dim CadFecha As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "FechaExpedicionFactura")
         If (CadFecha = "") Then
             Return ("Error: fecha no válida")
         End If
         Dim FechaFactura As Date = InfoGlobal.PlataformaFiscal.StringToFecha(CadFecha)
         RFirma.Fecha = FechaFactura
-        Dim NifEmisor As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NIF")
+        Dim NifEmisor As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "NIF")
         If (NifEmisor = "") Then
             Return ("Error: NIF no encontrado")
         End If
-        Dim ImporteTotal As String = Utilidades.XML.UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "ImporteTotalFactura")
+        Dim ImporteTotal As String = UtilsXML.BuscarPrimerValorNodoXml(XmlCorregido, "ImporteTotalFactura")
         If (ImporteTotal = "") Then
             Return ("Error: TotalFactura no encontrado")
         End If
@@ -126,7 +126,7 @@ Public Class CorrectorDocumentos_Zuzendu
 
         ' The message is first serialized with empty sections, so the target elements exist before
         ' they are filled from the corrected XML.
-        Dim Resultado As (DocXml As XmlDocument, [Error] As String) = Utilidades.XML.UtilsXML.SerializaObjeto_ToXmlDocument(SF)
+        Dim Resultado As (DocXml As XmlDocument, [Error] As String) = UtilsXML.SerializaObjeto_ToXmlDocument(SF)
         If (Resultado.Error <> "") Then Return (Resultado.Error)
 
         'Hay que copiar estos valores del "XmlCorregido" ya que el 'DocCorregido' no tiene todos los IVA desglosados, si existe un tipo más de IVA
@@ -136,17 +136,17 @@ Public Class CorrectorDocumentos_Zuzendu
 
         ' The previous-invoice chaining copied in with HuellaTBAI is dropped from the message.
         ' RFirma still keeps AnteriorFecha and AnteriorFirma.
-        Dim NodoAnt As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(Resultado.DocXml, "EncadenamientoFacturaAnterior")
+        Dim NodoAnt As XmlNode = UtilsXML.BuscarPrimerNodoXml(Resultado.DocXml, "EncadenamientoFacturaAnterior")
         If (NodoAnt IsNot Nothing) Then
             NodoAnt.ParentNode.RemoveChild(NodoAnt)
         End If
 
         ReasignarHuellaTbaiSoftware(Resultado.DocXml, InfoGlobal)
 
-        Dim CadDoc As String = Utilidades.XML.UtilsXML.SerializaXML_ToString(Resultado.DocXml)
+        Dim CadDoc As String = UtilsXML.SerializaXML_ToString(Resultado.DocXml)
         ' The stored document is the unsigned correction message, kept in the same field used for
         ' signed documents.
-        RFirma.DocumentoFirmadoZIP = Utilidades.CompresionCadenas.ZipString(CadDoc)
+        RFirma.DocumentoFirmadoZIP = CompresionCadenas.ZipString(CadDoc)
         RFirma.Firma = CadenaLongitudMaxima(RFirma.Firma, 100)
         Dim NifEmisorPropio As String = NifEmisor
         ' The identifier uses the unchanged signature together with the NIF and date taken from
@@ -182,11 +182,11 @@ Public Class CorrectorDocumentos_Zuzendu
     End Function
 
     Private Sub CopiarNodosEntreXML(ByVal XmlOrigen As XmlDocument, ByVal NombreNodo As String, ByVal XmlDestino As XmlDocument)
-        Dim Nodo1 As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(XmlOrigen, NombreNodo)
+        Dim Nodo1 As XmlNode = UtilsXML.BuscarPrimerNodoXml(XmlOrigen, NombreNodo)
         ' If either document lacks the node, nothing is copied and the destination keeps its empty
         ' element.
         If (Nodo1 Is Nothing) Then Return
-        Dim Nodo2 As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(XmlDestino, NombreNodo)
+        Dim Nodo2 As XmlNode = UtilsXML.BuscarPrimerNodoXml(XmlDestino, NombreNodo)
         If (Nodo2 Is Nothing) Then Return
         Nodo2.InnerXml = Nodo1.InnerXml
     End Sub
@@ -194,13 +194,13 @@ Public Class CorrectorDocumentos_Zuzendu
     Private Sub ReasignarHuellaTbaiSoftware(ByVal xmlDoc As XmlDocument, ByVal InfoGlobal As ControlFiscal.InfoGlobalControlFiscal)
         ' Only the first node named LicenciaTBAI, Nombre or Version is replaced. This relies on
         ' the software block holding the first element of each name.
-        Dim NodoLicenciaTBAI As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(xmlDoc, "LicenciaTBAI")
+        Dim NodoLicenciaTBAI As XmlNode = UtilsXML.BuscarPrimerNodoXml(xmlDoc, "LicenciaTBAI")
         If (NodoLicenciaTBAI IsNot Nothing) Then NodoLicenciaTBAI.InnerText = InfoGlobal.InfoSoftware.Licencia
 
-        Dim NodoSWNombre As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(xmlDoc, "Nombre")
+        Dim NodoSWNombre As XmlNode = UtilsXML.BuscarPrimerNodoXml(xmlDoc, "Nombre")
         If (NodoSWNombre IsNot Nothing) Then NodoSWNombre.InnerText = InfoGlobal.InfoSoftware.Software_Nombre
 
-        Dim NodoSWVersion As XmlNode = Utilidades.XML.UtilsXML.BuscarPrimerNodoXml(xmlDoc, "Version")
+        Dim NodoSWVersion As XmlNode = UtilsXML.BuscarPrimerNodoXml(xmlDoc, "Version")
         If (NodoSWVersion IsNot Nothing) Then NodoSWVersion.InnerText = InfoGlobal.InfoSoftware.Software_Version
     End Sub
 

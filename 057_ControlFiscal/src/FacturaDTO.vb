@@ -90,7 +90,7 @@ Public Class FacturaDTO
 		Destinatario_Direccion = FactInfo.Destinatario_Direccion
 
 		' Si se ha rellenado los campos de destinatario, la factura pasa a tener destinatario por muy simplificado que sea
-		If (Destinatario_Identificador.TipoID <> ParticipanteFiscal.EnumTipoID.T00_NoConsta) AndAlso Destinatario_Identificador.ValorID_Error = "" Then
+		If (Destinatario_Identificador.TipoID <> ParticipanteFiscal.EnumTipoID.T00_NoAsignado) AndAlso Destinatario_Identificador.ValorID_Error = "" Then
 			Destinatario_Requerido = True
 		End If
 
@@ -345,11 +345,11 @@ Public Class FacturaDTO
 	End Function
 
 	''' <summary>
-	''' Any identifier type other than T00_NoConsta counts, even one with a validation error. A
+	''' Any identifier type other than T00_NoAsignado counts, even one with a validation error. A
 	''' postal code alone counts too, while an address alone does not.
 	''' </summary>
 	Public Function HayDatosDestinatario() As Boolean
-		If Destinatario_Identificador IsNot Nothing AndAlso Destinatario_Identificador.TipoID <> ParticipanteFiscal.EnumTipoID.T00_NoConsta Then Return True
+		If Destinatario_Identificador IsNot Nothing AndAlso Destinatario_Identificador.TipoID <> ParticipanteFiscal.EnumTipoID.T00_NoAsignado Then Return True
 		If Not String.IsNullOrEmpty(Destinatario_Descripcion) Then Return True
 		If Not String.IsNullOrEmpty(Destinatario_CodigoPostal) Then Return True
 

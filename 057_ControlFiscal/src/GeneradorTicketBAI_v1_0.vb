@@ -149,7 +149,7 @@ Public Class GeneradorTicketBAI_v1_0
 
     ''' <summary>
     ''' Sums the taxable base per VAT rate. For example, lines at 21% of 100 and 50 and a line at
-    ''' 10% of 30 give {21: 150, 10: 30}. Only T00_NoComputa and T50 lines are skipped.
+    ''' 10% of 30 give {21: 150, 10: 30}. Only not-subject and T50 lines are skipped.
     ''' </summary>
     Private Shared Sub AddDesgloseFacturaNormalNoExento(DesgloseFactura As DesgloseFacturaType, Fact As FacturaDTO)
 
@@ -159,7 +159,7 @@ Public Class GeneradorTicketBAI_v1_0
             ' No computa: es No Sujeta 
             ' No Sujeta Exenta
             ' No Sujeta Revchasu
-            If Linea.TipoOperacionIVA = EnumeracionesFiscales.TipoOperacionIVA.T00_NoComputa OrElse Linea.TipoOperacionIVA = EnumeracionesFiscales.TipoOperacionIVA.T50_NoExentaConInversionSujetoPasivo Then
+            If EnumeracionesFiscales.ModoDeIVA(Linea.TipoOperacionIVA) = EnumeracionesFiscales.ModoOperacionIVA.NoSujeta OrElse Linea.TipoOperacionIVA = EnumeracionesFiscales.TipoOperacionIVA.T50_NoExentaConInversionSujetoPasivo Then
                 Continue For
             End If
             ' After the loop, opera holds the type of the last line that was counted.

@@ -49,7 +49,7 @@ Public Class LROE_AltaGipuzkoa
     ''' exception. Other exceptions reach the caller.
     ''' </summary>
     Private Function ComandoRemoto(ByVal URI As String,
-                            ByVal Certificado As Security.Cryptography.X509Certificates.X509Certificate,
+                            ByVal Certificado As System.Security.Cryptography.X509Certificates.X509Certificate,
                             CuerpoMensaje As String) As LROE_RespuestaWeb
 
         If Certificado Is Nothing Then

@@ -98,7 +98,7 @@ Public Class ProcesadorFiscal
 
                 ' Only a record just created in the store may be signed. Any other status
                 ' means the series and number are already registered.
-                If ResultadoFirmaEntity.Status <> EntityStatus.CreatedInStore Then
+                If ResultadoFirmaEntity.Status <> EntityStatus.Created Then
                     Return (Nothing, "LA FACTURA YA EXISTE EN LA BASE DE DATOS DEL CONTROL FISCAL")
                 End If
 

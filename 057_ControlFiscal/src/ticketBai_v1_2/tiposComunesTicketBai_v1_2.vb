@@ -1,0 +1,999 @@
+' Schema types that the files name in this namespace but do not hold: written from the same
+' schema's classes in the other TicketBAI namespaces of this project and from their callers.
+Namespace ticketBai_v1_2
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),
+ System.SerializableAttribute(),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="urn:ticketbai:emision")>
+Public Class SujetaType
+
+    ''' <summary>
+    ''' The item attributes fix the element names DetalleExenta and DetalleNoExenta. Renaming
+    ''' DetalleExentaType or DetalleNoExentaType therefore leaves the XML unchanged. A list of
+    ''' Nothing omits its wrapper, while an empty list writes an empty wrapper element.
+    ''' </summary>
+    Private _exenta As List(Of DetalleExentaType)
+
+    Private _noExenta As List(Of DetalleNoExentaType)
+
+    '''<remarks/>
+    <System.Xml.Serialization.XmlArrayAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>
+    <System.Xml.Serialization.XmlArrayItemAttribute("DetalleExenta", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=False)>
+    Public Property Exenta() As List(Of DetalleExentaType)
+        Get
+            Return Me._exenta
+        End Get
+        Set
+            Me._exenta = value
+        End Set
+    End Property
+
+    '''<remarks/>
+    <System.Xml.Serialization.XmlArrayAttribute(Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>
+    <System.Xml.Serialization.XmlArrayItemAttribute("DetalleNoExenta", Form:=System.Xml.Schema.XmlSchemaForm.Unqualified, IsNullable:=False)>
+    Public Property NoExenta() As List(Of DetalleNoExentaType)
+        Get
+            Return Me._noExenta
+        End Get
+        Set
+            Me._noExenta = value
+        End Set
+    End Property
+End Class
+
+'''<remarks/>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),
+ System.SerializableAttribute(),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="urn:ticketbai:emision")>
+Public Class TipoDesgloseType
+
+    ''' <summary>
+    ''' Only a DesgloseFacturaType or a DesgloseTipoOperacionType may be stored here. The serializer
+    ''' picks the element name, DesgloseFactura or DesgloseTipoOperacion, from the runtime type of
+    ''' the value, and any other type makes serialization throw an InvalidOperationException. On
+    ''' reading, the element name decides which of the two types is created. A value of Nothing
+    ''' leaves the element out.
+    ''' </summary>
+    Private _item As Object
+
+    '''<remarks/>
+    <System.Xml.Serialization.XmlElementAttribute("DesgloseFactura", GetType(DesgloseFacturaType), Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),
+     System.Xml.Serialization.XmlElementAttribute("DesgloseTipoOperacion", GetType(DesgloseTipoOperacionType), Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>
+    Public Property Item() As Object
+        Get
+            Return Me._item
+        End Get
+        Set
+            Me._item = value
+        End Set
+    End Property
+End Class
+
+	'''<remarks/>
+	<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),  _
+	 System.SerializableAttribute(),  _
+	 System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:ticketbai:emision")>  _
+	Public Enum SiNoType
+		
+		'''<remarks/>
+		S
+		
+		'''<remarks/>
+		N
+	End Enum
+
+	'''<remarks/>
+	<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),  _
+	 System.SerializableAttribute(),  _
+	 System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:ticketbai:emision")>  _
+	Public Enum CountryType2
+		
+		'''<remarks/>
+		AF
+		
+		'''<remarks/>
+		AL
+		
+		'''<remarks/>
+		DE
+		
+		'''<remarks/>
+		AD
+		
+		'''<remarks/>
+		AO
+		
+		'''<remarks/>
+		AI
+		
+		'''<remarks/>
+		AQ
+		
+		'''<remarks/>
+		AG
+		
+		'''<remarks/>
+		SA
+		
+		'''<remarks/>
+		DZ
+		
+		'''<remarks/>
+		AR
+		
+		'''<remarks/>
+		AM
+		
+		'''<remarks/>
+		AW
+		
+		'''<remarks/>
+		AU
+		
+		'''<remarks/>
+		AT
+		
+		'''<remarks/>
+		AZ
+		
+		'''<remarks/>
+		BS
+		
+		'''<remarks/>
+		BH
+		
+		'''<remarks/>
+		BD
+		
+		'''<remarks/>
+		BB
+		
+		'''<remarks/>
+		BE
+		
+		'''<remarks/>
+		BZ
+		
+		'''<remarks/>
+		BJ
+		
+		'''<remarks/>
+		BM
+		
+		'''<remarks/>
+		BY
+		
+		'''<remarks/>
+		BO
+		
+		'''<remarks/>
+		BA
+		
+		'''<remarks/>
+		BW
+		
+		'''<remarks/>
+		BV
+		
+		'''<remarks/>
+		BR
+		
+		'''<remarks/>
+		BN
+		
+		'''<remarks/>
+		BG
+		
+		'''<remarks/>
+		BF
+		
+		'''<remarks/>
+		BI
+		
+		'''<remarks/>
+		BT
+		
+		'''<remarks/>
+		CV
+		
+		'''<remarks/>
+		KY
+		
+		'''<remarks/>
+		KH
+		
+		'''<remarks/>
+		CM
+		
+		'''<remarks/>
+		CA
+		
+		'''<remarks/>
+		CF
+		
+		'''<remarks/>
+		CC
+		
+		'''<remarks/>
+		CO
+		
+		'''<remarks/>
+		KM
+		
+		'''<remarks/>
+		CG
+		
+		'''<remarks/>
+		CD
+		
+		'''<remarks/>
+		CK
+		
+		'''<remarks/>
+		KP
+		
+		'''<remarks/>
+		KR
+		
+		'''<remarks/>
+		CI
+		
+		'''<remarks/>
+		CR
+		
+		'''<remarks/>
+		HR
+		
+		'''<remarks/>
+		CU
+		
+		'''<remarks/>
+		TD
+		
+		'''<remarks/>
+		CZ
+		
+		'''<remarks/>
+		CL
+		
+		'''<remarks/>
+		CN
+		
+		'''<remarks/>
+		CY
+		
+		'''<remarks/>
+		CW
+		
+		'''<remarks/>
+		DK
+		
+		'''<remarks/>
+		DM
+		
+		'''<remarks/>
+		[DO]
+		
+		'''<remarks/>
+		EC
+		
+		'''<remarks/>
+		EG
+		
+		'''<remarks/>
+		AE
+		
+		'''<remarks/>
+		ER
+		
+		'''<remarks/>
+		SK
+		
+		'''<remarks/>
+		SI
+		
+		'''<remarks/>
+		ES
+		
+		'''<remarks/>
+		US
+		
+		'''<remarks/>
+		EE
+		
+		'''<remarks/>
+		ET
+		
+		'''<remarks/>
+		FO
+		
+		'''<remarks/>
+		PH
+		
+		'''<remarks/>
+		FI
+		
+		'''<remarks/>
+		FJ
+		
+		'''<remarks/>
+		FR
+		
+		'''<remarks/>
+		GA
+		
+		'''<remarks/>
+		GM
+		
+		'''<remarks/>
+		GE
+		
+		'''<remarks/>
+		GS
+		
+		'''<remarks/>
+		GH
+		
+		'''<remarks/>
+		GI
+		
+		'''<remarks/>
+		GD
+		
+		'''<remarks/>
+		GR
+		
+		'''<remarks/>
+		GL
+		
+		'''<remarks/>
+		GU
+		
+		'''<remarks/>
+		GT
+		
+		'''<remarks/>
+		GG
+		
+		'''<remarks/>
+		GN
+		
+		'''<remarks/>
+		GQ
+		
+		'''<remarks/>
+		GW
+		
+		'''<remarks/>
+		GY
+		
+		'''<remarks/>
+		HT
+		
+		'''<remarks/>
+		HM
+		
+		'''<remarks/>
+		HN
+		
+		'''<remarks/>
+		HK
+		
+		'''<remarks/>
+		HU
+		
+		'''<remarks/>
+		[IN]
+		
+		'''<remarks/>
+		ID
+		
+		'''<remarks/>
+		IR
+		
+		'''<remarks/>
+		IQ
+		
+		'''<remarks/>
+		IE
+		
+		'''<remarks/>
+		IM
+		
+		'''<remarks/>
+		[IS]
+		
+		'''<remarks/>
+		IL
+		
+		'''<remarks/>
+		IT
+		
+		'''<remarks/>
+		JM
+		
+		'''<remarks/>
+		JP
+		
+		'''<remarks/>
+		JE
+		
+		'''<remarks/>
+		JO
+		
+		'''<remarks/>
+		KZ
+		
+		'''<remarks/>
+		KE
+		
+		'''<remarks/>
+		KG
+		
+		'''<remarks/>
+		KI
+		
+		'''<remarks/>
+		KW
+		
+		'''<remarks/>
+		LA
+		
+		'''<remarks/>
+		LS
+		
+		'''<remarks/>
+		LV
+		
+		'''<remarks/>
+		LB
+		
+		'''<remarks/>
+		LR
+		
+		'''<remarks/>
+		LY
+		
+		'''<remarks/>
+		LI
+		
+		'''<remarks/>
+		LT
+		
+		'''<remarks/>
+		LU
+		
+		'''<remarks/>
+		XG
+		
+		'''<remarks/>
+		MO
+		
+		'''<remarks/>
+		MK
+		
+		'''<remarks/>
+		MG
+		
+		'''<remarks/>
+		MY
+		
+		'''<remarks/>
+		MW
+		
+		'''<remarks/>
+		MV
+		
+		'''<remarks/>
+		ML
+		
+		'''<remarks/>
+		MT
+		
+		'''<remarks/>
+		FK
+		
+		'''<remarks/>
+		MP
+		
+		'''<remarks/>
+		MA
+		
+		'''<remarks/>
+		MH
+		
+		'''<remarks/>
+		MU
+		
+		'''<remarks/>
+		MR
+		
+		'''<remarks/>
+		YT
+		
+		'''<remarks/>
+		UM
+		
+		'''<remarks/>
+		MX
+		
+		'''<remarks/>
+		FM
+		
+		'''<remarks/>
+		MD
+		
+		'''<remarks/>
+		MC
+		
+		'''<remarks/>
+		MN
+		
+		'''<remarks/>
+		[ME]
+		
+		'''<remarks/>
+		MS
+		
+		'''<remarks/>
+		MZ
+		
+		'''<remarks/>
+		MM
+		
+		'''<remarks/>
+		NA
+		
+		'''<remarks/>
+		NR
+		
+		'''<remarks/>
+		CX
+		
+		'''<remarks/>
+		NP
+		
+		'''<remarks/>
+		NI
+		
+		'''<remarks/>
+		NE
+		
+		'''<remarks/>
+		NG
+		
+		'''<remarks/>
+		NU
+		
+		'''<remarks/>
+		NF
+		
+		'''<remarks/>
+		NO
+		
+		'''<remarks/>
+		NC
+		
+		'''<remarks/>
+		NZ
+		
+		'''<remarks/>
+		IO
+		
+		'''<remarks/>
+		OM
+		
+		'''<remarks/>
+		NL
+		
+		'''<remarks/>
+		BQ
+		
+		'''<remarks/>
+		PK
+		
+		'''<remarks/>
+		PW
+		
+		'''<remarks/>
+		PA
+		
+		'''<remarks/>
+		PG
+		
+		'''<remarks/>
+		PY
+		
+		'''<remarks/>
+		PE
+		
+		'''<remarks/>
+		PN
+		
+		'''<remarks/>
+		PF
+		
+		'''<remarks/>
+		PL
+		
+		'''<remarks/>
+		PT
+		
+		'''<remarks/>
+		PR
+		
+		'''<remarks/>
+		QA
+		
+		'''<remarks/>
+		GB
+		
+		'''<remarks/>
+		RW
+		
+		'''<remarks/>
+		RO
+		
+		'''<remarks/>
+		RU
+		
+		'''<remarks/>
+		SB
+		
+		'''<remarks/>
+		SV
+		
+		'''<remarks/>
+		WS
+		
+		'''<remarks/>
+		[AS]
+		
+		'''<remarks/>
+		KN
+		
+		'''<remarks/>
+		SM
+		
+		'''<remarks/>
+		SX
+		
+		'''<remarks/>
+		PM
+		
+		'''<remarks/>
+		VC
+		
+		'''<remarks/>
+		SH
+		
+		'''<remarks/>
+		LC
+		
+		'''<remarks/>
+		ST
+		
+		'''<remarks/>
+		SN
+		
+		'''<remarks/>
+		RS
+		
+		'''<remarks/>
+		SC
+		
+		'''<remarks/>
+		SL
+		
+		'''<remarks/>
+		SG
+		
+		'''<remarks/>
+		SY
+		
+		'''<remarks/>
+		SO
+		
+		'''<remarks/>
+		LK
+		
+		'''<remarks/>
+		SZ
+		
+		'''<remarks/>
+		ZA
+		
+		'''<remarks/>
+		SD
+		
+		'''<remarks/>
+		SS
+		
+		'''<remarks/>
+		SE
+		
+		'''<remarks/>
+		CH
+		
+		'''<remarks/>
+		SR
+		
+		'''<remarks/>
+		TH
+		
+		'''<remarks/>
+		TW
+		
+		'''<remarks/>
+		TZ
+		
+		'''<remarks/>
+		TJ
+		
+		'''<remarks/>
+		PS
+		
+		'''<remarks/>
+		TF
+		
+		'''<remarks/>
+		TL
+		
+		'''<remarks/>
+		TG
+		
+		'''<remarks/>
+		TK
+		
+		'''<remarks/>
+		[TO]
+		
+		'''<remarks/>
+		TT
+		
+		'''<remarks/>
+		TN
+		
+		'''<remarks/>
+		TC
+		
+		'''<remarks/>
+		TM
+		
+		'''<remarks/>
+		TR
+		
+		'''<remarks/>
+		TV
+		
+		'''<remarks/>
+		UA
+		
+		'''<remarks/>
+		UG
+		
+		'''<remarks/>
+		UY
+		
+		'''<remarks/>
+		UZ
+		
+		'''<remarks/>
+		VU
+		
+		'''<remarks/>
+		VA
+		
+		'''<remarks/>
+		VE
+		
+		'''<remarks/>
+		VN
+		
+		'''<remarks/>
+		VG
+		
+		'''<remarks/>
+		VI
+		
+		'''<remarks/>
+		WF
+		
+		'''<remarks/>
+		YE
+		
+		'''<remarks/>
+		DJ
+		
+		'''<remarks/>
+		ZM
+		
+		'''<remarks/>
+		ZW
+		
+		'''<remarks/>
+		QU
+		
+		'''<remarks/>
+		XB
+		
+		'''<remarks/>
+		XU
+		
+		'''<remarks/>
+		XN
+	End Enum
+
+	'''<remarks/>
+	<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),  _
+	 System.SerializableAttribute(),  _
+	 System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:ticketbai:emision")>  _
+	Public Enum IDTypeType
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("02")>  _
+		Item02
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("03")>  _
+		Item03
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("04")>  _
+		Item04
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("05")>  _
+		Item05
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("06")>  _
+		Item06
+	End Enum
+
+	'''<remarks/>
+	<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),  _
+	 System.SerializableAttribute(),  _
+	 System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:ticketbai:emision")>  _
+	Public Enum EmitidaPorTercerosType
+		
+		'''<remarks/>
+		T
+		
+		'''<remarks/>
+		N
+		
+		'''<remarks/>
+		D
+	End Enum
+
+	'''<remarks/>
+	<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),  _
+	 System.SerializableAttribute(),  _
+	 System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:ticketbai:emision")>  _
+	Public Enum TipoOperacionSujetaNoExentaType
+		
+		'''<remarks/>
+		S1
+		
+		'''<remarks/>
+		S2
+	End Enum
+
+	'''<remarks/>
+	<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),  _
+	 System.SerializableAttribute(),  _
+	 System.Xml.Serialization.XmlTypeAttribute([Namespace]:="urn:ticketbai:emision")>  _
+	Public Enum IdOperacionesTrascendenciaTributariaType
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("01")>  _
+		Item01
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("02")>  _
+		Item02
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("03")>  _
+		Item03
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("04")>  _
+		Item04
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("05")>  _
+		Item05
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("06")>  _
+		Item06
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("07")>  _
+		Item07
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("08")>  _
+		Item08
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("09")>  _
+		Item09
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("10")>  _
+		Item10
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("11")>  _
+		Item11
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("12")>  _
+		Item12
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("13")>  _
+		Item13
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("14")>  _
+		Item14
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("15")>  _
+		Item15
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("19")>  _
+		Item19
+		<System.Xml.Serialization.XmlEnumAttribute("51")>  _
+		Item51
+		
+		'''<remarks/>
+		<System.Xml.Serialization.XmlEnumAttribute("52")>  _
+		Item52
+		<System.Xml.Serialization.XmlEnumAttribute("53")>  _
+		Item53
+	End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),
+ System.SerializableAttribute(),
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="urn:ticketbai:emision")>
+Public Enum IDVersionTicketBaiType
+    <System.Xml.Serialization.XmlEnumAttribute("1.2")>
+    Item12
+End Enum
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.8.3752.0"),
+ System.SerializableAttribute(),
+ System.Diagnostics.DebuggerStepThroughAttribute(),
+ System.ComponentModel.DesignerCategoryAttribute("code"),
+ System.Xml.Serialization.XmlTypeAttribute(Namespace:="urn:ticketbai:emision")>
+Public Class EntidadDesarrolladoraType
+
+    Private _item As Object
+
+    ''' <summary>
+    ''' The developer is given by NIF (a String) or by IDOtro, as the recipient is.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute("IDOtro", GetType(IDOtro), Form:=System.Xml.Schema.XmlSchemaForm.Unqualified),
+     System.Xml.Serialization.XmlElementAttribute("NIF", GetType(String), Form:=System.Xml.Schema.XmlSchemaForm.Unqualified)>
+    Public Property Item() As Object
+        Get
+            Return Me._item
+        End Get
+        Set
+            Me._item = value
+        End Set
+    End Property
+End Class
+
+End Namespace
