@@ -42,15 +42,15 @@ Public Class ResultadoFirmaData
     Public Property ResultadosPrevios As List(Of ResultadoFirmaOld) Implements IResultadoFirma.ResultadosPrevios
     Public Property TipoEnvioServidor As EnumeracionesFiscales.TipoEnvioServidor Implements IResultadoFirma.TipoEnvioServidor
 
-    Public Property IndexSerieNumero As String Implements IResultadoFirma.IndexSerieNumero
+    Public Property IndexSerieNumero As String
 
-    Public Property IndexSerieFechaNumero As String Implements IResultadoFirma.IndexSerieFechaNumero
+    Public Property IndexSerieFechaNumero As String
 
     ''' <summary>
     ''' The signed document is stored zipped. This returns it as text by decompressing
     ''' DocumentoFirmadoZIP.
     ''' </summary>
-    Function DocumentoFirmadoString() As String
+    Function DocumentoFirmadoString() As String Implements IResultadoFirma.DocumentoFirmadoString
         Return ControlFiscal.CompresionCadenas.UnzipBytes(Me.DocumentoFirmadoZIP)
     End Function
 
