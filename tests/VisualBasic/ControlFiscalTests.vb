@@ -87,7 +87,7 @@ Public Class ControlFiscalTests
         ' Identifier and QR follow from the signature just made.
         Assert.Matches("^TBAI-12345678Z-050324-.{13}-\d{3}$", Resultado.Identificativo)
         Assert.StartsWith(Resultado.Identificativo.Split("-"c)(3), Resultado.Firma)
-        Assert.StartsWith("https://tbai.prep.gipuzkoa.eus/qr/?id=" & Resultado.Identificativo, Resultado.CodigoQR)
+        Assert.StartsWith("https://tbai.prep.gipuzkoa.eus/qr/?id=" & Uri.EscapeDataString(Resultado.Identificativo), Resultado.CodigoQR)
         Assert.Contains("&s=T1&nf=124&i=41.80&cr=", Resultado.CodigoQR)
     End Sub
 
