@@ -7,6 +7,7 @@ using System.Timers;
 using BDPAgent;
 using PriraRex.AgentServiceInterface;
 using PriraRex.BDPInterface;
+using PriraRex.RENVERELInterface;
 using PriraRex.Infrastructure;
 using log4net;
 using log4net.Core;

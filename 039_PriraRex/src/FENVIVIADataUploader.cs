@@ -2,6 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using PriraRex.BDPInterface;
+using PriraRex.RENVERELInterface;
 using PriraRex.Logger;
 using log4net;
 

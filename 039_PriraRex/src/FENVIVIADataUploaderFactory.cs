@@ -1,5 +1,6 @@
 using System;
 using PriraRex.BDPInterface;
+using PriraRex.RENVERELInterface;
 using PriraRex.Logger;
 using log4net;
 

@@ -3,7 +3,7 @@ using BDPAgent.BDPInterface;
 using System;
 using PriraRex.Interface;
 using System.Collections.Generic;
-using PriraRex.BDPInterface;
+using EmpInfo = PriraRex.BDPInterface.EmpInfo;
 using System.Reflection;
 
 namespace BDPAgent

@@ -1,6 +1,6 @@
 using System;
 using System.Collections.Generic;
-using PriraRex.BDPInterface;
+using EmpInfo = PriraRex.BDPInterface.EmpInfo;
 using PriraRex.Interface;
 
 namespace BDPAgent.BDPInterface

@@ -8,7 +8,7 @@ namespace BDPAgent.Connectivity
 {
     public static class ExportAgent
     {
-        const string BaseUrl = "https://export.example/ImportFrameworkWeb/transdata";
+        static readonly string BaseUrl = System.Configuration.ConfigurationManager.AppSettings["BDPAgent.ExportUrl"] ?? "https://export.example/ImportFrameworkWeb/transdata";
         const int UploadInterval = 5000;
         const string Protocol = "BDP";
         const int Version = 1;

@@ -1,5 +1,5 @@
 using System;
-using PriraRex.BDPInterface;
+using EmpInfo = PriraRex.BDPInterface.EmpInfo;
 using BDPAgent.BDPInterface;
 
 namespace BDPAgent.TransactionModel
