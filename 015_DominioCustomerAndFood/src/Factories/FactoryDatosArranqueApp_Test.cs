@@ -6,7 +6,7 @@ using DominioCustomerAndFood.Almacenamiento.Estructuras;
 using DominioCustomerAndFood.Utilidades;
 using System;
 using System.Collections.Generic;
-using static BrabeRo.WebLink_Comandos_InOut;
+using BrabeRo.WebLink_Comandos_InOut;
 
 namespace DominioCustomerAndFood.Factories
 {

@@ -1,4 +1,3 @@
-using DominioCustomerAndFood.Connection.Bean;
 using DominioCustomerAndFood.Configuraciones.Traducciones;
 
 namespace DominioCustomerAndFood.Recursos

@@ -7,6 +7,9 @@ Public Enum EnumOrderEndType
   ''' </summary>
   AutomaticEnd = 0
   CheckedByWaiter = 1
+  ' End types that 015_DominioCustomerAndFood and 010 name.
+  Take_away = 2
+  Externo = 3
 
 End Enum
 End Namespace

@@ -6,6 +6,9 @@ Public Enum EnumPaymentOperationType
   ''' </summary>
   Sale = 0
   Auth = 1
+  ' Operation kinds that 015_DominioCustomerAndFood and its callers name.
+  OrderPayment = 2
+  Refund = 3
 
 End Enum
 End Namespace

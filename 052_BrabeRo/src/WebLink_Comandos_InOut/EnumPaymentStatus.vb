@@ -12,6 +12,13 @@ Public Enum EnumPaymentStatus
   Authorizing = 5
   Executing = 6
   ChoosingDCC = 7
+  ' Results of applying a payment, as 015_DominioCustomerAndFood reads them.
+  ApplyOk = 8
+  ApplyKoTimeout_UserNotEdit = 9
+  ApplyKoTimeout_SignatureNotEdit = 10
+  ApplyKoUserCancelled_SignatureCancelled = 11
+  ApplyKoChargebackByUser = 12
+  ApplyKoTimeoutUserReferenceNotFinished = 13
 
 End Enum
 End Namespace

@@ -2,8 +2,7 @@ using System;
 
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.App
 {
-    [System.Serializable]
-    public class DatosConfiguracionApp
+    public partial class DatosConfiguracionApp
     {
         public EnumTipoAplicacion TipoAplicacion { get; set; }
 
@@ -12,7 +11,7 @@ namespace DominioCustomerAndFood.Almacenamiento.Entidades.App
         public bool MostrarBotonLlamarAlCamarero { get; set; }
 
         public bool ModoSoloLectura {
-            get { return TipoAplicacion == EnumTipoAplicacion.SoloConsulta || TipoAplicacion == EnumTipoAplicacion.SoloCartaMasPagos || TipoAplicacion == EnumTipoAplicacion.SoloCobroComandas; }
+            get { return TipoAplicacion == EnumTipoAplicacion.SoloCarta || TipoAplicacion == EnumTipoAplicacion.SoloCartaMasPagos || TipoAplicacion == EnumTipoAplicacion.SoloCobroComandas; }
         }
 
         public bool PermitirModoSoloLectura
@@ -31,7 +30,7 @@ namespace DominioCustomerAndFood.Almacenamiento.Entidades.App
         }
     }
 
-    public class DatosControlInicioAplicacion
+    public partial class DatosControlInicioAplicacion
     {
         public DateTime FechaImpedirNuevasComandasHasta_PorDefecto { get; } = new DateTime(1900, 1, 1, 0, 0, 0, DateTimeKind.Utc);
 

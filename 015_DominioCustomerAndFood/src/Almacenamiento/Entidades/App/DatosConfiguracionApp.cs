@@ -3,7 +3,7 @@ using System;
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.App
 {
     [Serializable()]
-    public class DatosConfiguracionApp
+    public partial class DatosConfiguracionApp
     {
         public bool VerBotonRedireccionPanelEstablecimiento { get; set; }
         public bool VerBotonNavigationBarSuperior { get; set; }

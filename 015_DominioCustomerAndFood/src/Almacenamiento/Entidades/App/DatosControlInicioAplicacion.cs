@@ -3,7 +3,7 @@ using System;
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.App
 {
     [Serializable()]
-    public class DatosControlInicioAplicacion
+    public partial class DatosControlInicioAplicacion
     {
         public Boolean InicioAppEsSimulacion { get; set; }
         public Boolean InicializarDatosComanda { get; set; }

@@ -1,6 +1,6 @@
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.Establecimiento
 {
-    public class DatosConfiguracionConexionEstablecimiento
+    public partial class DatosConfiguracionConexionEstablecimiento
     {
         public string IpDns { get; set; }
         public int Puerto { get; set; }

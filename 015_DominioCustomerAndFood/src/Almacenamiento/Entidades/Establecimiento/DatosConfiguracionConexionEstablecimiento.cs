@@ -4,7 +4,7 @@ using System.Collections.Generic;
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.Establecimiento
 {
     [Serializable()]
-    public class DatosConfiguracionConexionEstablecimiento
+    public partial class DatosConfiguracionConexionEstablecimiento
     {
         public String CodigoLocal { get; set; }
         public Int32 CodigoSalon { get; set; }

@@ -11,8 +11,7 @@ namespace DominioCustomerAndFood.Almacenamiento.Entidades.Idiomas
         public string Ruta_Grafico { get; set; }
     }
 
-    [System.Serializable]
-    public class DatosConfiguracionIdiomas
+    public partial class DatosConfiguracionIdiomas
     {
         public List<DatosConfiguracionIdioma> Lista { get; set; }
 

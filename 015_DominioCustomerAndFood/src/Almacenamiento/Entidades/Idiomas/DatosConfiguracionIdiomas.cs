@@ -3,7 +3,7 @@ using System;
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.Idiomas
 {
     [Serializable()]
-    public class DatosConfiguracionIdiomas
+    public partial class DatosConfiguracionIdiomas
     {
         public Boolean VerListaDeIdiomasEnCliente { get; set; }
         public Boolean VerBanderasEnLosIdiomasDelCliente { get; set; }

@@ -2,7 +2,7 @@ using BrabeRo.WebLink_Comandos_InOut;
 
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.PasarelaDePago
 {
-    public class DatosConfiguracionPasarelaPago
+    public partial class DatosConfiguracionPasarelaPago
     {
         public long IdFormaDePagoBDP { get; set; }
         public EnumPaymentGatewayType TipoPasarela { get; set; }

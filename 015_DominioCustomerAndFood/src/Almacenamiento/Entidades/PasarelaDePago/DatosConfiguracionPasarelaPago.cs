@@ -3,7 +3,7 @@ using System;
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.PasarelaDePago
 {
     [Serializable()]
-    public class DatosConfiguracionPasarelaPago
+    public partial class DatosConfiguracionPasarelaPago
     {
         public Boolean PagoEnCajaActivado { get; set; }
         public Boolean PagoConPasarelaActivado { get; set; }

@@ -3,7 +3,7 @@ using System;
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.Pedidos
 {
     [Serializable()]
-    public class DatosComandaPago
+    public partial class DatosComandaPago
     {
         public String CodigoPagoTicketLinea { get; set; }
         public String CodigoFormaPago { get; set; }

@@ -2,8 +2,7 @@ using BrabeRo.WebLink_Comandos_InOut;
 
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.Pedidos
 {
-    [System.Serializable]
-    public class DatosConfiguracionComanda
+    public partial class DatosConfiguracionComanda
     {
         public EnumOrderEndType OrderEndType { get; set; }
 

@@ -3,7 +3,7 @@ using System;
 namespace DominioCustomerAndFood.Almacenamiento.Entidades.Pedidos
 {
     [Serializable()]
-    public class DatosConfiguracionComanda
+    public partial class DatosConfiguracionComanda
     {
         public Boolean MostrarTituloArticulosComanda { get; set; }
         public Boolean MostrarAlertaNuevoArticuloEnComanda { get; set; }
