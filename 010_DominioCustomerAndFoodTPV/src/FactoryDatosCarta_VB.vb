@@ -1,5 +1,5 @@
 Imports DominioCustomerAndFood
-Imports DatosTPV = DominioCustomerAndFood_TPV.Datos.Estructuras
+Imports DatosTPV = DominioCustomerAndFood_TPV
 
 
 Partial Public Class FactoryDatosCarta_VB

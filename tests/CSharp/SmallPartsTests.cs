@@ -77,3 +77,67 @@ namespace Backend.Tests
         }
     }
 }
+
+namespace Backend.Tests
+{
+    using DominioCustomerAndFood.Almacenamiento.Entidades.Carta;
+    using DominioCustomerAndFood.Almacenamiento.Estructuras;
+    using DominioCustomerAndFood.Almacenamiento.Transporte;
+    using DominioCustomerAndFood.Factories;
+    using PasarelasModel.GlobalPayments;
+
+    // 044_PasarelasModel: the payment gateway's request and response models, as the gateway
+    // client (008) reads and writes them with System.Text.Json and web options.
+    public class PasarelasModelTests
+    {
+        [Fact]
+        public void GatewayResponseIsReadFromJson()
+        {
+            var json = "{\"amount\":1250,\"transactionId\":\"T-77\",\"transactionType\":\"SALE\",\"result\":0,\"status\":1," +
+                       "\"currencyCode\":\"EUR\",\"transactionNumber\":\"240101000123\"," +
+                       "\"additionalData\":{\"transactionData\":{\"isDCC\":true,\"type\":\"Sale\"}}}";
+
+            var response = System.Text.Json.JsonSerializer.Deserialize<PaymentResponse>(json, System.Text.Json.JsonSerializerOptions.Web);
+
+            Assert.Equal(1250, response.Amount);
+            Assert.Equal("T-77", response.TransactionId);
+            Assert.Equal("240101000123", response.TransactionNumber);
+            Assert.True(response.Additional.TransData.IsDCC);
+            Assert.Equal("Sale", response.Additional.TransData.Type);
+        }
+
+        [Fact]
+        public void PaymentRequestIsWrittenWithTheGatewayNames()
+        {
+            var request = new PaymentRequestParams { Amount = 990, TransactionId = "T-78" };
+
+            var json = System.Text.Json.JsonSerializer.Serialize(request, System.Text.Json.JsonSerializerOptions.Web);
+
+            Assert.Contains("\"amount\":990", json);
+            Assert.Contains("\"transactionId\":\"T-78\"", json);
+            Assert.Contains("\"paymentApp\":\"comercia\"", json);
+            Assert.Contains("\"currencyCode\":\"EUR\"", json);
+        }
+    }
+
+    // 015_DominioCustomerAndFood: the carta travels between point of sale and web app packed by
+    // Paqueteria (JSON with type names, optionally zipped); it must come back whole.
+    public class DominioCustomerAndFoodTests
+    {
+        [Fact]
+        public void CartaSurvivesPackingAndUnpacking()
+        {
+            var carta = FactoryDatosCarta_Test.DameEstructuraConfiguracionCartaTest();
+            var paqueteria = new Paqueteria(true);
+
+            var paquete = paqueteria.EmpaquetarToString(carta);
+            var vuelta = paqueteria.DesempaquetarFromString<EstructuraConfiguracionCarta>(paquete);
+
+            var departamento = Assert.Single(vuelta.DatosConfiguracionCarta.DatosNodos);
+            Assert.Equal("Hamburguesas", Assert.IsType<DatosConfiguracionDepartamento>(departamento.Entidad).Nombre);
+            var articulo = Assert.IsType<DatosConfiguracionArticulo>(Assert.Single(departamento.Subnodos).Entidad);
+            Assert.Equal(9.5, articulo.Precio);
+            Assert.Equal(3, articulo.PerfilAgrupacionesComentarios.Comentarios.Count);
+        }
+    }
+}
