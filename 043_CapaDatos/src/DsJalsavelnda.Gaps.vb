@@ -1,0 +1,480 @@
+Option Strict Off
+Option Explicit On
+
+' Gaps of the typed DataSet DsJalsavelnda: the members, row classes and events that the
+' designer pieces of the first commit name but no file holds, written in the designer's
+' own shape from the columns the pieces and the table adapters declare.
+
+Partial Public Class DsJalsavelnda
+    Inherits Global.System.Data.DataSet
+
+    Private tableJalsavelnda_Mensajes As Jalsavelnda_MensajesDataTable
+
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Jalsavelnda_Mensajes() As Jalsavelnda_MensajesDataTable
+        Get
+            Return Me.tableJalsavelnda_Mensajes
+        End Get
+    End Property
+
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DsJalsavelnda = CType(MyBase.Clone,DsJalsavelnda)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableJalsavelnda_Mensajes = CType(MyBase.Tables("Jalsavelnda_Mensajes"),Jalsavelnda_MensajesDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableJalsavelnda_Mensajes) Is Nothing) Then
+                Me.tableJalsavelnda_Mensajes.InitVars
+            End If
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "DsJalsavelnda"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DsJalsavelnda.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableJalsavelnda_Mensajes = New Jalsavelnda_MensajesDataTable()
+        MyBase.Tables.Add(Me.tableJalsavelnda_Mensajes)
+    End Sub
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub Jalsavelnda_MensajesRowChangeEventHandler(ByVal sender As Object, ByVal e As Jalsavelnda_MensajesRowChangeEvent)
+
+    Partial Public Class Jalsavelnda_MensajesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Jalsavelnda_MensajesRow)
+
+        Private columnCodigo_Terminal As Global.System.Data.DataColumn
+
+        Private columnTipo As Global.System.Data.DataColumn
+
+        Private columnSalon As Global.System.Data.DataColumn
+
+        Private columnMesa As Global.System.Data.DataColumn
+
+        Private columnFechaHora As Global.System.Data.DataColumn
+
+        Private columnLeido As Global.System.Data.DataColumn
+
+        Private columnMensaje As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Jalsavelnda_Mensajes"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property Codigo_TerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Terminal
+            End Get
+        End Property
+
+        Public ReadOnly Property TipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo
+            End Get
+        End Property
+
+        Public ReadOnly Property SalonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalon
+            End Get
+        End Property
+
+        Public ReadOnly Property MesaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMesa
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaHoraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFechaHora
+            End Get
+        End Property
+
+        Public ReadOnly Property LeidoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLeido
+            End Get
+        End Property
+
+        Public ReadOnly Property MensajeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnMensaje
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Jalsavelnda_MensajesRow
+            Get
+                Return CType(Me.Rows(index),Jalsavelnda_MensajesRow)
+            End Get
+        End Property
+
+        Public Event Jalsavelnda_MensajesRowChanging As Jalsavelnda_MensajesRowChangeEventHandler
+
+        Public Event Jalsavelnda_MensajesRowChanged As Jalsavelnda_MensajesRowChangeEventHandler
+
+        Public Event Jalsavelnda_MensajesRowDeleting As Jalsavelnda_MensajesRowChangeEventHandler
+
+        Public Event Jalsavelnda_MensajesRowDeleted As Jalsavelnda_MensajesRowChangeEventHandler
+
+        Public Overloads Sub AddJalsavelnda_MensajesRow(ByVal row As Jalsavelnda_MensajesRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddJalsavelnda_MensajesRow(ByVal Codigo_Terminal As Integer, ByVal Tipo As Integer, ByVal Salon As Integer, ByVal Mesa As Integer, ByVal FechaHora As Date, ByVal Leido As Boolean, ByVal Mensaje As String) As Jalsavelnda_MensajesRow
+            Dim rowJalsavelnda_MensajesRow As Jalsavelnda_MensajesRow = CType(Me.NewRow,Jalsavelnda_MensajesRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo_Terminal, Tipo, Salon, Mesa, FechaHora, Leido, Mensaje}
+            rowJalsavelnda_MensajesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowJalsavelnda_MensajesRow)
+            Return rowJalsavelnda_MensajesRow
+        End Function
+
+        Public Function FindByCodigo_TerminalFechaHoraMesaSalonTipo(ByVal Codigo_Terminal As Integer, ByVal FechaHora As Date, ByVal Mesa As Integer, ByVal Salon As Integer, ByVal Tipo As Integer) As Jalsavelnda_MensajesRow
+            Return CType(Me.Rows.Find(New Object() {Codigo_Terminal, FechaHora, Mesa, Salon, Tipo}),Jalsavelnda_MensajesRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Jalsavelnda_MensajesDataTable = CType(MyBase.Clone,Jalsavelnda_MensajesDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Jalsavelnda_MensajesDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo_Terminal = MyBase.Columns("Codigo_Terminal")
+            Me.columnTipo = MyBase.Columns("Tipo")
+            Me.columnSalon = MyBase.Columns("Salon")
+            Me.columnMesa = MyBase.Columns("Mesa")
+            Me.columnFechaHora = MyBase.Columns("FechaHora")
+            Me.columnLeido = MyBase.Columns("Leido")
+            Me.columnMensaje = MyBase.Columns("Mensaje")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo_Terminal = New Global.System.Data.DataColumn("Codigo_Terminal", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Terminal)
+            Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo)
+            Me.columnSalon = New Global.System.Data.DataColumn("Salon", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalon)
+            Me.columnMesa = New Global.System.Data.DataColumn("Mesa", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMesa)
+            Me.columnFechaHora = New Global.System.Data.DataColumn("FechaHora", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFechaHora)
+            Me.columnLeido = New Global.System.Data.DataColumn("Leido", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLeido)
+            Me.columnMensaje = New Global.System.Data.DataColumn("Mensaje", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnMensaje)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo_Terminal, Me.columnFechaHora, Me.columnMesa, Me.columnSalon, Me.columnTipo}, true))
+            Me.columnCodigo_Terminal.AllowDBNull = false
+            Me.columnFechaHora.AllowDBNull = false
+            Me.columnMesa.AllowDBNull = false
+            Me.columnSalon.AllowDBNull = false
+            Me.columnTipo.AllowDBNull = false
+        End Sub
+
+        Public Function NewJalsavelnda_MensajesRow() As Jalsavelnda_MensajesRow
+            Return CType(Me.NewRow,Jalsavelnda_MensajesRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Jalsavelnda_MensajesRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Jalsavelnda_MensajesRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Jalsavelnda_MensajesRowChanged(Me, New Jalsavelnda_MensajesRowChangeEvent(CType(e.Row,Jalsavelnda_MensajesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Jalsavelnda_MensajesRowChanging(Me, New Jalsavelnda_MensajesRowChangeEvent(CType(e.Row,Jalsavelnda_MensajesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Jalsavelnda_MensajesRowDeleted(Me, New Jalsavelnda_MensajesRowChangeEvent(CType(e.Row,Jalsavelnda_MensajesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Jalsavelnda_MensajesRowDeleting(Me, New Jalsavelnda_MensajesRowChangeEvent(CType(e.Row,Jalsavelnda_MensajesRow), e.Action))
+        End Sub
+
+        Public Sub RemoveJalsavelnda_MensajesRow(ByVal row As Jalsavelnda_MensajesRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Jalsavelnda_MensajesRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableJalsavelnda_Mensajes As Jalsavelnda_MensajesDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableJalsavelnda_Mensajes = CType(Me.Table,Jalsavelnda_MensajesDataTable)
+        End Sub
+
+        Public Property Codigo_Terminal() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableJalsavelnda_Mensajes.Codigo_TerminalColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Terminal' in table 'Jalsavelnda_Mensajes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJalsavelnda_Mensajes.Codigo_TerminalColumn) = value
+            End Set
+        End Property
+
+        Public Property Tipo() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableJalsavelnda_Mensajes.TipoColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo' in table 'Jalsavelnda_Mensajes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJalsavelnda_Mensajes.TipoColumn) = value
+            End Set
+        End Property
+
+        Public Property Salon() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableJalsavelnda_Mensajes.SalonColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Salon' in table 'Jalsavelnda_Mensajes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJalsavelnda_Mensajes.SalonColumn) = value
+            End Set
+        End Property
+
+        Public Property Mesa() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableJalsavelnda_Mensajes.MesaColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Mesa' in table 'Jalsavelnda_Mensajes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJalsavelnda_Mensajes.MesaColumn) = value
+            End Set
+        End Property
+
+        Public Property FechaHora() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableJalsavelnda_Mensajes.FechaHoraColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FechaHora' in table 'Jalsavelnda_Mensajes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJalsavelnda_Mensajes.FechaHoraColumn) = value
+            End Set
+        End Property
+
+        Public Property Leido() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableJalsavelnda_Mensajes.LeidoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Leido' in table 'Jalsavelnda_Mensajes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJalsavelnda_Mensajes.LeidoColumn) = value
+            End Set
+        End Property
+
+        Public Property Mensaje() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableJalsavelnda_Mensajes.MensajeColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Mensaje' in table 'Jalsavelnda_Mensajes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableJalsavelnda_Mensajes.MensajeColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_TerminalNull() As Boolean
+            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.Codigo_TerminalColumn)
+        End Function
+
+        Public Sub SetCodigo_TerminalNull()
+            Me(Me.tableJalsavelnda_Mensajes.Codigo_TerminalColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTipoNull() As Boolean
+            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.TipoColumn)
+        End Function
+
+        Public Sub SetTipoNull()
+            Me(Me.tableJalsavelnda_Mensajes.TipoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSalonNull() As Boolean
+            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.SalonColumn)
+        End Function
+
+        Public Sub SetSalonNull()
+            Me(Me.tableJalsavelnda_Mensajes.SalonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsMesaNull() As Boolean
+            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.MesaColumn)
+        End Function
+
+        Public Sub SetMesaNull()
+            Me(Me.tableJalsavelnda_Mensajes.MesaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFechaHoraNull() As Boolean
+            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.FechaHoraColumn)
+        End Function
+
+        Public Sub SetFechaHoraNull()
+            Me(Me.tableJalsavelnda_Mensajes.FechaHoraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsLeidoNull() As Boolean
+            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.LeidoColumn)
+        End Function
+
+        Public Sub SetLeidoNull()
+            Me(Me.tableJalsavelnda_Mensajes.LeidoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsMensajeNull() As Boolean
+            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.MensajeColumn)
+        End Function
+
+        Public Sub SetMensajeNull()
+            Me(Me.tableJalsavelnda_Mensajes.MensajeColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class Jalsavelnda_MensajesRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Jalsavelnda_MensajesRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Jalsavelnda_MensajesRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Jalsavelnda_MensajesRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class

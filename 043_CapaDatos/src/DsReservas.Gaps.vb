@@ -1,0 +1,1035 @@
+Option Strict Off
+Option Explicit On
+
+' Gaps of the typed DataSet DsReservas: the members, row classes and events that the
+' designer pieces of the first commit name but no file holds, written in the designer's
+' own shape from the columns the pieces and the table adapters declare.
+
+Partial Public Class DsReservas
+    Inherits Global.System.Data.DataSet
+
+    Private tableReservas_CabeceraConsulta As Reservas_CabeceraConsultaDataTable
+
+    Private tableReservas_Cabecera As Reservas_CabeceraDataTable
+
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Reservas_CabeceraConsulta() As Reservas_CabeceraConsultaDataTable
+        Get
+            Return Me.tableReservas_CabeceraConsulta
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Reservas_Cabecera() As Reservas_CabeceraDataTable
+        Get
+            Return Me.tableReservas_Cabecera
+        End Get
+    End Property
+
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DsReservas = CType(MyBase.Clone,DsReservas)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableReservas_CabeceraConsulta = CType(MyBase.Tables("Reservas_CabeceraConsulta"),Reservas_CabeceraConsultaDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableReservas_CabeceraConsulta) Is Nothing) Then
+                Me.tableReservas_CabeceraConsulta.InitVars
+            End If
+        End If
+        Me.tableReservas_Cabecera = CType(MyBase.Tables("Reservas_Cabecera"),Reservas_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableReservas_Cabecera) Is Nothing) Then
+                Me.tableReservas_Cabecera.InitVars
+            End If
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "DsReservas"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DsReservas.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableReservas_CabeceraConsulta = New Reservas_CabeceraConsultaDataTable()
+        MyBase.Tables.Add(Me.tableReservas_CabeceraConsulta)
+        Me.tableReservas_Cabecera = New Reservas_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableReservas_Cabecera)
+    End Sub
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Public Delegate Sub Reservas_CabeceraConsultaRowChangeEventHandler(ByVal sender As Object, ByVal e As Reservas_CabeceraConsultaRowChangeEvent)
+
+    Public Delegate Sub Reservas_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Reservas_CabeceraRowChangeEvent)
+
+    Partial Public Class Reservas_CabeceraConsultaDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Reservas_CabeceraConsultaRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnTurno As Global.System.Data.DataColumn
+
+        Private columnDiaYHora As Global.System.Data.DataColumn
+
+        Private columnCliente As Global.System.Data.DataColumn
+
+        Private columnTelefono1 As Global.System.Data.DataColumn
+
+        Private columnTelefono2 As Global.System.Data.DataColumn
+
+        Private columnComensales As Global.System.Data.DataColumn
+
+        Private columnSalon As Global.System.Data.DataColumn
+
+        Private columnNotas As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Reservas_CabeceraConsulta"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property TurnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTurno
+            End Get
+        End Property
+
+        Public ReadOnly Property DiaYHoraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiaYHora
+            End Get
+        End Property
+
+        Public ReadOnly Property ClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCliente
+            End Get
+        End Property
+
+        Public ReadOnly Property Telefono1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefono1
+            End Get
+        End Property
+
+        Public ReadOnly Property Telefono2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefono2
+            End Get
+        End Property
+
+        Public ReadOnly Property ComensalesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComensales
+            End Get
+        End Property
+
+        Public ReadOnly Property SalonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalon
+            End Get
+        End Property
+
+        Public ReadOnly Property NotasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNotas
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Reservas_CabeceraConsultaRow
+            Get
+                Return CType(Me.Rows(index),Reservas_CabeceraConsultaRow)
+            End Get
+        End Property
+
+        Public Event Reservas_CabeceraConsultaRowChanging As Reservas_CabeceraConsultaRowChangeEventHandler
+
+        Public Event Reservas_CabeceraConsultaRowChanged As Reservas_CabeceraConsultaRowChangeEventHandler
+
+        Public Event Reservas_CabeceraConsultaRowDeleting As Reservas_CabeceraConsultaRowChangeEventHandler
+
+        Public Event Reservas_CabeceraConsultaRowDeleted As Reservas_CabeceraConsultaRowChangeEventHandler
+
+        Public Overloads Sub AddReservas_CabeceraConsultaRow(ByVal row As Reservas_CabeceraConsultaRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddReservas_CabeceraConsultaRow(ByVal Codigo As Decimal, ByVal Turno As Decimal, ByVal DiaYHora As Date, ByVal Cliente As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Comensales As Decimal, ByVal Salon As Decimal, ByVal Notas As String) As Reservas_CabeceraConsultaRow
+            Dim rowReservas_CabeceraConsultaRow As Reservas_CabeceraConsultaRow = CType(Me.NewRow,Reservas_CabeceraConsultaRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Turno, DiaYHora, Cliente, Telefono1, Telefono2, Comensales, Salon, Notas}
+            rowReservas_CabeceraConsultaRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowReservas_CabeceraConsultaRow)
+            Return rowReservas_CabeceraConsultaRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As Reservas_CabeceraConsultaRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),Reservas_CabeceraConsultaRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Reservas_CabeceraConsultaDataTable = CType(MyBase.Clone,Reservas_CabeceraConsultaDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Reservas_CabeceraConsultaDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnTurno = MyBase.Columns("Turno")
+            Me.columnDiaYHora = MyBase.Columns("DiaYHora")
+            Me.columnCliente = MyBase.Columns("Cliente")
+            Me.columnTelefono1 = MyBase.Columns("Telefono1")
+            Me.columnTelefono2 = MyBase.Columns("Telefono2")
+            Me.columnComensales = MyBase.Columns("Comensales")
+            Me.columnSalon = MyBase.Columns("Salon")
+            Me.columnNotas = MyBase.Columns("Notas")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnTurno = New Global.System.Data.DataColumn("Turno", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTurno)
+            Me.columnDiaYHora = New Global.System.Data.DataColumn("DiaYHora", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiaYHora)
+            Me.columnCliente = New Global.System.Data.DataColumn("Cliente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCliente)
+            Me.columnTelefono1 = New Global.System.Data.DataColumn("Telefono1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefono1)
+            Me.columnTelefono2 = New Global.System.Data.DataColumn("Telefono2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefono2)
+            Me.columnComensales = New Global.System.Data.DataColumn("Comensales", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComensales)
+            Me.columnSalon = New Global.System.Data.DataColumn("Salon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalon)
+            Me.columnNotas = New Global.System.Data.DataColumn("Notas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotas)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewReservas_CabeceraConsultaRow() As Reservas_CabeceraConsultaRow
+            Return CType(Me.NewRow,Reservas_CabeceraConsultaRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Reservas_CabeceraConsultaRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Reservas_CabeceraConsultaRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Reservas_CabeceraConsultaRowChanged(Me, New Reservas_CabeceraConsultaRowChangeEvent(CType(e.Row,Reservas_CabeceraConsultaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Reservas_CabeceraConsultaRowChanging(Me, New Reservas_CabeceraConsultaRowChangeEvent(CType(e.Row,Reservas_CabeceraConsultaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Reservas_CabeceraConsultaRowDeleted(Me, New Reservas_CabeceraConsultaRowChangeEvent(CType(e.Row,Reservas_CabeceraConsultaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Reservas_CabeceraConsultaRowDeleting(Me, New Reservas_CabeceraConsultaRowChangeEvent(CType(e.Row,Reservas_CabeceraConsultaRow), e.Action))
+        End Sub
+
+        Public Sub RemoveReservas_CabeceraConsultaRow(ByVal row As Reservas_CabeceraConsultaRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Reservas_CabeceraConsultaRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableReservas_CabeceraConsulta As Reservas_CabeceraConsultaDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableReservas_CabeceraConsulta = CType(Me.Table,Reservas_CabeceraConsultaDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Turno() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.TurnoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Turno' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.TurnoColumn) = value
+            End Set
+        End Property
+
+        Public Property DiaYHora() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.DiaYHoraColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiaYHora' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.DiaYHoraColumn) = value
+            End Set
+        End Property
+
+        Public Property Cliente() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.ClienteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cliente' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.ClienteColumn) = value
+            End Set
+        End Property
+
+        Public Property Telefono1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.Telefono1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono1' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.Telefono1Column) = value
+            End Set
+        End Property
+
+        Public Property Telefono2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.Telefono2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono2' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.Telefono2Column) = value
+            End Set
+        End Property
+
+        Public Property Comensales() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.ComensalesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comensales' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.ComensalesColumn) = value
+            End Set
+        End Property
+
+        Public Property Salon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.SalonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Salon' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.SalonColumn) = value
+            End Set
+        End Property
+
+        Public Property Notas() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_CabeceraConsulta.NotasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Notas' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_CabeceraConsulta.NotasColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableReservas_CabeceraConsulta.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTurnoNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.TurnoColumn)
+        End Function
+
+        Public Sub SetTurnoNull()
+            Me(Me.tableReservas_CabeceraConsulta.TurnoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDiaYHoraNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.DiaYHoraColumn)
+        End Function
+
+        Public Sub SetDiaYHoraNull()
+            Me(Me.tableReservas_CabeceraConsulta.DiaYHoraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsClienteNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.ClienteColumn)
+        End Function
+
+        Public Sub SetClienteNull()
+            Me(Me.tableReservas_CabeceraConsulta.ClienteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTelefono1Null() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.Telefono1Column)
+        End Function
+
+        Public Sub SetTelefono1Null()
+            Me(Me.tableReservas_CabeceraConsulta.Telefono1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTelefono2Null() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.Telefono2Column)
+        End Function
+
+        Public Sub SetTelefono2Null()
+            Me(Me.tableReservas_CabeceraConsulta.Telefono2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsComensalesNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.ComensalesColumn)
+        End Function
+
+        Public Sub SetComensalesNull()
+            Me(Me.tableReservas_CabeceraConsulta.ComensalesColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSalonNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.SalonColumn)
+        End Function
+
+        Public Sub SetSalonNull()
+            Me(Me.tableReservas_CabeceraConsulta.SalonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNotasNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.NotasColumn)
+        End Function
+
+        Public Sub SetNotasNull()
+            Me(Me.tableReservas_CabeceraConsulta.NotasColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class Reservas_CabeceraConsultaRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Reservas_CabeceraConsultaRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Reservas_CabeceraConsultaRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Reservas_CabeceraConsultaRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class Reservas_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Reservas_CabeceraRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnTurno As Global.System.Data.DataColumn
+
+        Private columnDiaYHora As Global.System.Data.DataColumn
+
+        Private columnCliente As Global.System.Data.DataColumn
+
+        Private columnTelefono1 As Global.System.Data.DataColumn
+
+        Private columnTelefono2 As Global.System.Data.DataColumn
+
+        Private columnComensales As Global.System.Data.DataColumn
+
+        Private columnSalon As Global.System.Data.DataColumn
+
+        Private columnNotas As Global.System.Data.DataColumn
+
+        Private columnCodCliente As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Reservas_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property TurnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTurno
+            End Get
+        End Property
+
+        Public ReadOnly Property DiaYHoraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDiaYHora
+            End Get
+        End Property
+
+        Public ReadOnly Property ClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCliente
+            End Get
+        End Property
+
+        Public ReadOnly Property Telefono1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefono1
+            End Get
+        End Property
+
+        Public ReadOnly Property Telefono2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTelefono2
+            End Get
+        End Property
+
+        Public ReadOnly Property ComensalesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComensales
+            End Get
+        End Property
+
+        Public ReadOnly Property SalonColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSalon
+            End Get
+        End Property
+
+        Public ReadOnly Property NotasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNotas
+            End Get
+        End Property
+
+        Public ReadOnly Property CodClienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodCliente
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Reservas_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),Reservas_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event Reservas_CabeceraRowChanging As Reservas_CabeceraRowChangeEventHandler
+
+        Public Event Reservas_CabeceraRowChanged As Reservas_CabeceraRowChangeEventHandler
+
+        Public Event Reservas_CabeceraRowDeleting As Reservas_CabeceraRowChangeEventHandler
+
+        Public Event Reservas_CabeceraRowDeleted As Reservas_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddReservas_CabeceraRow(ByVal row As Reservas_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddReservas_CabeceraRow(ByVal Codigo As Decimal, ByVal Turno As Decimal, ByVal DiaYHora As Date, ByVal Cliente As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Comensales As Decimal, ByVal Salon As Decimal, ByVal Notas As String, ByVal CodCliente As Integer) As Reservas_CabeceraRow
+            Dim rowReservas_CabeceraRow As Reservas_CabeceraRow = CType(Me.NewRow,Reservas_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Turno, DiaYHora, Cliente, Telefono1, Telefono2, Comensales, Salon, Notas, CodCliente}
+            rowReservas_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowReservas_CabeceraRow)
+            Return rowReservas_CabeceraRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As Reservas_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),Reservas_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Reservas_CabeceraDataTable = CType(MyBase.Clone,Reservas_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Reservas_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnTurno = MyBase.Columns("Turno")
+            Me.columnDiaYHora = MyBase.Columns("DiaYHora")
+            Me.columnCliente = MyBase.Columns("Cliente")
+            Me.columnTelefono1 = MyBase.Columns("Telefono1")
+            Me.columnTelefono2 = MyBase.Columns("Telefono2")
+            Me.columnComensales = MyBase.Columns("Comensales")
+            Me.columnSalon = MyBase.Columns("Salon")
+            Me.columnNotas = MyBase.Columns("Notas")
+            Me.columnCodCliente = MyBase.Columns("CodCliente")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnTurno = New Global.System.Data.DataColumn("Turno", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTurno)
+            Me.columnDiaYHora = New Global.System.Data.DataColumn("DiaYHora", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDiaYHora)
+            Me.columnCliente = New Global.System.Data.DataColumn("Cliente", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCliente)
+            Me.columnTelefono1 = New Global.System.Data.DataColumn("Telefono1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefono1)
+            Me.columnTelefono2 = New Global.System.Data.DataColumn("Telefono2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTelefono2)
+            Me.columnComensales = New Global.System.Data.DataColumn("Comensales", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComensales)
+            Me.columnSalon = New Global.System.Data.DataColumn("Salon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalon)
+            Me.columnNotas = New Global.System.Data.DataColumn("Notas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNotas)
+            Me.columnCodCliente = New Global.System.Data.DataColumn("CodCliente", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodCliente)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewReservas_CabeceraRow() As Reservas_CabeceraRow
+            Return CType(Me.NewRow,Reservas_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Reservas_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Reservas_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Reservas_CabeceraRowChanged(Me, New Reservas_CabeceraRowChangeEvent(CType(e.Row,Reservas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Reservas_CabeceraRowChanging(Me, New Reservas_CabeceraRowChangeEvent(CType(e.Row,Reservas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Reservas_CabeceraRowDeleted(Me, New Reservas_CabeceraRowChangeEvent(CType(e.Row,Reservas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Reservas_CabeceraRowDeleting(Me, New Reservas_CabeceraRowChangeEvent(CType(e.Row,Reservas_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveReservas_CabeceraRow(ByVal row As Reservas_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Reservas_CabeceraRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableReservas_Cabecera As Reservas_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableReservas_Cabecera = CType(Me.Table,Reservas_CabeceraDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Turno() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.TurnoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Turno' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.TurnoColumn) = value
+            End Set
+        End Property
+
+        Public Property DiaYHora() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.DiaYHoraColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiaYHora' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.DiaYHoraColumn) = value
+            End Set
+        End Property
+
+        Public Property Cliente() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.ClienteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cliente' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.ClienteColumn) = value
+            End Set
+        End Property
+
+        Public Property Telefono1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.Telefono1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono1' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.Telefono1Column) = value
+            End Set
+        End Property
+
+        Public Property Telefono2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.Telefono2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono2' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.Telefono2Column) = value
+            End Set
+        End Property
+
+        Public Property Comensales() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.ComensalesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comensales' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.ComensalesColumn) = value
+            End Set
+        End Property
+
+        Public Property Salon() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.SalonColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Salon' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.SalonColumn) = value
+            End Set
+        End Property
+
+        Public Property Notas() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.NotasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Notas' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.NotasColumn) = value
+            End Set
+        End Property
+
+        Public Property CodCliente() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableReservas_Cabecera.CodClienteColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodCliente' in table 'Reservas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableReservas_Cabecera.CodClienteColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableReservas_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTurnoNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.TurnoColumn)
+        End Function
+
+        Public Sub SetTurnoNull()
+            Me(Me.tableReservas_Cabecera.TurnoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDiaYHoraNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.DiaYHoraColumn)
+        End Function
+
+        Public Sub SetDiaYHoraNull()
+            Me(Me.tableReservas_Cabecera.DiaYHoraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsClienteNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.ClienteColumn)
+        End Function
+
+        Public Sub SetClienteNull()
+            Me(Me.tableReservas_Cabecera.ClienteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTelefono1Null() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.Telefono1Column)
+        End Function
+
+        Public Sub SetTelefono1Null()
+            Me(Me.tableReservas_Cabecera.Telefono1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTelefono2Null() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.Telefono2Column)
+        End Function
+
+        Public Sub SetTelefono2Null()
+            Me(Me.tableReservas_Cabecera.Telefono2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsComensalesNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.ComensalesColumn)
+        End Function
+
+        Public Sub SetComensalesNull()
+            Me(Me.tableReservas_Cabecera.ComensalesColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSalonNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.SalonColumn)
+        End Function
+
+        Public Sub SetSalonNull()
+            Me(Me.tableReservas_Cabecera.SalonColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNotasNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.NotasColumn)
+        End Function
+
+        Public Sub SetNotasNull()
+            Me(Me.tableReservas_Cabecera.NotasColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodClienteNull() As Boolean
+            Return Me.IsNull(Me.tableReservas_Cabecera.CodClienteColumn)
+        End Function
+
+        Public Sub SetCodClienteNull()
+            Me(Me.tableReservas_Cabecera.CodClienteColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class Reservas_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Reservas_CabeceraRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Reservas_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Reservas_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class
