@@ -3059,7 +3059,7 @@ Partial Public Class DsCamareros
         End Sub
 
         Private Sub InitClass()
-            Me.columnCamarero = New Global.System.Data.DataColumn("Camarero", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCamarero = New Global.System.Data.DataColumn("Camarero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCamarero)
         End Sub
 
@@ -3110,10 +3110,10 @@ Partial Public Class DsCamareros
             Me.tableCamareros_AccesoInformes = CType(Me.Table,Camareros_AccesoInformesDataTable)
         End Sub
 
-        Public Property Camarero() As String
+        Public Property Camarero() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCamareros_AccesoInformes.CamareroColumn),String)
+                    Return CType(Me(Me.tableCamareros_AccesoInformes.CamareroColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Camarero' in table 'Camareros_AccesoInformes' is DBNull.", e)
                 End Try
@@ -3258,7 +3258,7 @@ Partial Public Class DsCamareros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddCamareros_ExtrasControlPresenciaRow(ByVal Camarero As String, ByVal Linea As Decimal, ByVal Fecha As Date, ByVal Horas As Boolean, ByVal CampoNumerico As String, ByVal CampoString As String) As Camareros_ExtrasControlPresenciaRow
+        Public Overloads Function AddCamareros_ExtrasControlPresenciaRow(ByVal Camarero As Decimal, ByVal Linea As Decimal, ByVal Fecha As Date, ByVal Horas As Boolean, ByVal CampoNumerico As String, ByVal CampoString As String) As Camareros_ExtrasControlPresenciaRow
             Dim rowCamareros_ExtrasControlPresenciaRow As Camareros_ExtrasControlPresenciaRow = CType(Me.NewRow,Camareros_ExtrasControlPresenciaRow)
             Dim columnValuesArray() As Object = New Object() {Camarero, Linea, Fecha, Horas, CampoNumerico, CampoString}
             rowCamareros_ExtrasControlPresenciaRow.ItemArray = columnValuesArray
@@ -3266,7 +3266,7 @@ Partial Public Class DsCamareros
             Return rowCamareros_ExtrasControlPresenciaRow
         End Function
 
-        Public Function FindByCamareroLinea(ByVal Camarero As String, ByVal Linea As Decimal) As Camareros_ExtrasControlPresenciaRow
+        Public Function FindByCamareroLinea(ByVal Camarero As Decimal, ByVal Linea As Decimal) As Camareros_ExtrasControlPresenciaRow
             Return CType(Me.Rows.Find(New Object() {Camarero, Linea}),Camareros_ExtrasControlPresenciaRow)
         End Function
 
@@ -3290,7 +3290,7 @@ Partial Public Class DsCamareros
         End Sub
 
         Private Sub InitClass()
-            Me.columnCamarero = New Global.System.Data.DataColumn("Camarero", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCamarero = New Global.System.Data.DataColumn("Camarero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCamarero)
             Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea)
@@ -3354,10 +3354,10 @@ Partial Public Class DsCamareros
             Me.tableCamareros_ExtrasControlPresencia = CType(Me.Table,Camareros_ExtrasControlPresenciaDataTable)
         End Sub
 
-        Public Property Camarero() As String
+        Public Property Camarero() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCamareros_ExtrasControlPresencia.CamareroColumn),String)
+                    Return CType(Me(Me.tableCamareros_ExtrasControlPresencia.CamareroColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Camarero' in table 'Camareros_ExtrasControlPresencia' is DBNull.", e)
                 End Try
