@@ -2772,7 +2772,7 @@ Partial Public Class DsConfigGalvonia
         End Sub
 
         Private Sub InitClass()
-            Me.columnCodPlantilla = New Global.System.Data.DataColumn("CodPlantilla", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodPlantilla = New Global.System.Data.DataColumn("CodPlantilla", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodPlantilla)
         End Sub
 
@@ -2823,10 +2823,10 @@ Partial Public Class DsConfigGalvonia
             Me.tablePlantilla_Galvonia_Lineas = CType(Me.Table,Plantilla_Galvonia_LineasDataTable)
         End Sub
 
-        Public Property CodPlantilla() As String
+        Public Property CodPlantilla() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePlantilla_Galvonia_Lineas.CodPlantillaColumn),String)
+                    Return CType(Me(Me.tablePlantilla_Galvonia_Lineas.CodPlantillaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CodPlantilla' in table 'Plantilla_Galvonia_Lineas' is DBNull.", e)
                 End Try
