@@ -792,19 +792,6 @@ Partial Public Class DsAnulaciones
             End Set
         End Property
 
-        Public Property Hora_Linea() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableAnulaciones.Hora_LineaColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Linea' in table 'Anulaciones' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAnulaciones.Hora_LineaColumn) = value
-            End Set
-        End Property
-
         Public Property Empleado_Anulacion() As Decimal
             Get
                 Try 
@@ -815,19 +802,6 @@ Partial Public Class DsAnulaciones
             End Get
             Set
                 Me(Me.tableAnulaciones.Empleado_AnulacionColumn) = value
-            End Set
-        End Property
-
-        Public Property Empleado_Linea() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableAnulaciones.Empleado_LineaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado_Linea' in table 'Anulaciones' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAnulaciones.Empleado_LineaColumn) = value
             End Set
         End Property
 
@@ -922,19 +896,6 @@ Partial Public Class DsAnulaciones
             End Set
         End Property
 
-        Public Property Anulada_Handy() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableAnulaciones.Anulada_HandyColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Anulada_Handy' in table 'Anulaciones' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAnulaciones.Anulada_HandyColumn) = value
-            End Set
-        End Property
-
         Public Property Motivo() As String
             Get
                 Try 
@@ -971,19 +932,6 @@ Partial Public Class DsAnulaciones
             End Get
             Set
                 Me(Me.tableAnulaciones.VieneDeLaSeparacionColumn) = value
-            End Set
-        End Property
-
-        Public Property Num_ReferenciaComanda() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableAnulaciones.Num_ReferenciaComandaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_ReferenciaComanda' in table 'Anulaciones' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAnulaciones.Num_ReferenciaComandaColumn) = value
             End Set
         End Property
 
@@ -1069,281 +1017,17 @@ Partial Public Class DsAnulaciones
             Return Me.IsNull(Me.tableAnulaciones.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableAnulaciones.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableAnulaciones.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableAnulaciones.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableAnulaciones.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableAnulaciones.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_AnulacionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Tipo_AnulacionColumn)
-        End Function
-
-        Public Sub SetTipo_AnulacionNull()
-            Me(Me.tableAnulaciones.Tipo_AnulacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_ComandaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Tipo_ComandaColumn)
-        End Function
-
-        Public Sub SetTipo_ComandaNull()
-            Me(Me.tableAnulaciones.Tipo_ComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableAnulaciones.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableAnulaciones.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableAnulaciones.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableAnulaciones.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableAnulaciones.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableAnulaciones.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSuplementoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.SuplementoColumn)
-        End Function
-
-        Public Sub SetSuplementoNull()
-            Me(Me.tableAnulaciones.SuplementoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto1_ImporteNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Dto1_ImporteColumn)
-        End Function
-
-        Public Sub SetDto1_ImporteNull()
-            Me(Me.tableAnulaciones.Dto1_ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Total_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_LineaNull()
-            Me(Me.tableAnulaciones.Total_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_AnulacionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Hora_AnulacionColumn)
-        End Function
-
-        Public Sub SetHora_AnulacionNull()
-            Me(Me.tableAnulaciones.Hora_AnulacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Hora_LineaColumn)
-        End Function
-
-        Public Sub SetHora_LineaNull()
-            Me(Me.tableAnulaciones.Hora_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_AnulacionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Empleado_AnulacionColumn)
-        End Function
-
-        Public Sub SetEmpleado_AnulacionNull()
-            Me(Me.tableAnulaciones.Empleado_AnulacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Empleado_LineaColumn)
-        End Function
-
-        Public Sub SetEmpleado_LineaNull()
-            Me(Me.tableAnulaciones.Empleado_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableAnulaciones.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMesaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.MesaColumn)
-        End Function
-
-        Public Sub SetMesaNull()
-            Me(Me.tableAnulaciones.MesaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_Ticket_AparcadoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Numero_Ticket_AparcadoColumn)
-        End Function
-
-        Public Sub SetNumero_Ticket_AparcadoNull()
-            Me(Me.tableAnulaciones.Numero_Ticket_AparcadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTabureteNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.TabureteColumn)
-        End Function
-
-        Public Sub SetTabureteNull()
-            Me(Me.tableAnulaciones.TabureteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEnviada_Imp_AuxNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Enviada_Imp_AuxColumn)
-        End Function
-
-        Public Sub SetEnviada_Imp_AuxNull()
-            Me(Me.tableAnulaciones.Enviada_Imp_AuxColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComprobante_EmitidoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Comprobante_EmitidoColumn)
-        End Function
-
-        Public Sub SetComprobante_EmitidoNull()
-            Me(Me.tableAnulaciones.Comprobante_EmitidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCreada_HandyNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Creada_HandyColumn)
-        End Function
-
-        Public Sub SetCreada_HandyNull()
-            Me(Me.tableAnulaciones.Creada_HandyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnulada_HandyNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Anulada_HandyColumn)
-        End Function
-
-        Public Sub SetAnulada_HandyNull()
-            Me(Me.tableAnulaciones.Anulada_HandyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMotivoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.MotivoColumn)
-        End Function
-
-        Public Sub SetMotivoNull()
-            Me(Me.tableAnulaciones.MotivoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVieneDeLaDivisionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.VieneDeLaDivisionColumn)
-        End Function
-
-        Public Sub SetVieneDeLaDivisionNull()
-            Me(Me.tableAnulaciones.VieneDeLaDivisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVieneDeLaSeparacionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.VieneDeLaSeparacionColumn)
-        End Function
-
-        Public Sub SetVieneDeLaSeparacionNull()
-            Me(Me.tableAnulaciones.VieneDeLaSeparacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_ReferenciaComandaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Num_ReferenciaComandaColumn)
-        End Function
-
-        Public Sub SetNum_ReferenciaComandaNull()
-            Me(Me.tableAnulaciones.Num_ReferenciaComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Num_DocumentoColumn)
-        End Function
-
-        Public Sub SetNum_DocumentoNull()
-            Me(Me.tableAnulaciones.Num_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSubmesaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.SubmesaColumn)
-        End Function
-
-        Public Sub SetSubmesaNull()
-            Me(Me.tableAnulaciones.SubmesaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIva_IncluidoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Iva_IncluidoColumn)
-        End Function
-
-        Public Sub SetIva_IncluidoNull()
-            Me(Me.tableAnulaciones.Iva_IncluidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPorcentaje_IvaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.Porcentaje_IvaColumn)
-        End Function
-
-        Public Sub SetPorcentaje_IvaNull()
-            Me(Me.tableAnulaciones.Porcentaje_IvaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerieTpvNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.SerieTpvColumn)
-        End Function
-
-        Public Sub SetSerieTpvNull()
-            Me(Me.tableAnulaciones.SerieTpvColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroDocNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones.NumeroDocColumn)
-        End Function
-
-        Public Sub SetNumeroDocNull()
-            Me(Me.tableAnulaciones.NumeroDocColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class AnulacionesRowChangeEvent

@@ -722,19 +722,6 @@ Partial Public Class DsAnulacionesAuxiliares
             End Set
         End Property
 
-        Public Property Hora_Linea() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableAnulaciones_Auxiliares.Hora_LineaColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Linea' in table 'Anulaciones_Auxiliares' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAnulaciones_Auxiliares.Hora_LineaColumn) = value
-            End Set
-        End Property
-
         Public Property Empleado_Anulacion() As Decimal
             Get
                 Try 
@@ -745,19 +732,6 @@ Partial Public Class DsAnulacionesAuxiliares
             End Get
             Set
                 Me(Me.tableAnulaciones_Auxiliares.Empleado_AnulacionColumn) = value
-            End Set
-        End Property
-
-        Public Property Empleado_Linea() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableAnulaciones_Auxiliares.Empleado_LineaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado_Linea' in table 'Anulaciones_Auxiliares' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAnulaciones_Auxiliares.Empleado_LineaColumn) = value
             End Set
         End Property
 
@@ -852,19 +826,6 @@ Partial Public Class DsAnulacionesAuxiliares
             End Set
         End Property
 
-        Public Property Anulada_Handy() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableAnulaciones_Auxiliares.Anulada_HandyColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Anulada_Handy' in table 'Anulaciones_Auxiliares' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAnulaciones_Auxiliares.Anulada_HandyColumn) = value
-            End Set
-        End Property
-
         Public Property VieneDeLaDivision() As Boolean
             Get
                 Try 
@@ -888,19 +849,6 @@ Partial Public Class DsAnulacionesAuxiliares
             End Get
             Set
                 Me(Me.tableAnulaciones_Auxiliares.VieneDeLaSeparacionColumn) = value
-            End Set
-        End Property
-
-        Public Property Num_ReferenciaComanda() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableAnulaciones_Auxiliares.Num_ReferenciaComandaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_ReferenciaComanda' in table 'Anulaciones_Auxiliares' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableAnulaciones_Auxiliares.Num_ReferenciaComandaColumn) = value
             End Set
         End Property
 
@@ -973,249 +921,13 @@ Partial Public Class DsAnulacionesAuxiliares
             Return Me.IsNull(Me.tableAnulaciones_Auxiliares.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableAnulaciones_Auxiliares.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableAnulaciones_Auxiliares.FechaColumn)
         End Function
 
-        Public Sub SetFechaNull()
-            Me(Me.tableAnulaciones_Auxiliares.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableAnulaciones_Auxiliares.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableAnulaciones_Auxiliares.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_AnulacionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Tipo_AnulacionColumn)
-        End Function
-
-        Public Sub SetTipo_AnulacionNull()
-            Me(Me.tableAnulaciones_Auxiliares.Tipo_AnulacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_ComandaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Tipo_ComandaColumn)
-        End Function
-
-        Public Sub SetTipo_ComandaNull()
-            Me(Me.tableAnulaciones_Auxiliares.Tipo_ComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_DesgloseNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Tipo_DesgloseColumn)
-        End Function
-
-        Public Sub SetTipo_DesgloseNull()
-            Me(Me.tableAnulaciones_Auxiliares.Tipo_DesgloseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableAnulaciones_Auxiliares.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableAnulaciones_Auxiliares.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableAnulaciones_Auxiliares.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableAnulaciones_Auxiliares.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableAnulaciones_Auxiliares.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_AnulacionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Hora_AnulacionColumn)
-        End Function
-
-        Public Sub SetHora_AnulacionNull()
-            Me(Me.tableAnulaciones_Auxiliares.Hora_AnulacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Hora_LineaColumn)
-        End Function
-
-        Public Sub SetHora_LineaNull()
-            Me(Me.tableAnulaciones_Auxiliares.Hora_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_AnulacionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Empleado_AnulacionColumn)
-        End Function
-
-        Public Sub SetEmpleado_AnulacionNull()
-            Me(Me.tableAnulaciones_Auxiliares.Empleado_AnulacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Empleado_LineaColumn)
-        End Function
-
-        Public Sub SetEmpleado_LineaNull()
-            Me(Me.tableAnulaciones_Auxiliares.Empleado_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableAnulaciones_Auxiliares.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMesaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.MesaColumn)
-        End Function
-
-        Public Sub SetMesaNull()
-            Me(Me.tableAnulaciones_Auxiliares.MesaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_Ticket_AparcadoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Numero_Ticket_AparcadoColumn)
-        End Function
-
-        Public Sub SetNumero_Ticket_AparcadoNull()
-            Me(Me.tableAnulaciones_Auxiliares.Numero_Ticket_AparcadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTabureteNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.TabureteColumn)
-        End Function
-
-        Public Sub SetTabureteNull()
-            Me(Me.tableAnulaciones_Auxiliares.TabureteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEnviada_Imp_AuxNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Enviada_Imp_AuxColumn)
-        End Function
-
-        Public Sub SetEnviada_Imp_AuxNull()
-            Me(Me.tableAnulaciones_Auxiliares.Enviada_Imp_AuxColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComprobante_EmitidoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Comprobante_EmitidoColumn)
-        End Function
-
-        Public Sub SetComprobante_EmitidoNull()
-            Me(Me.tableAnulaciones_Auxiliares.Comprobante_EmitidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCreada_HandyNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Creada_HandyColumn)
-        End Function
-
-        Public Sub SetCreada_HandyNull()
-            Me(Me.tableAnulaciones_Auxiliares.Creada_HandyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnulada_HandyNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Anulada_HandyColumn)
-        End Function
-
-        Public Sub SetAnulada_HandyNull()
-            Me(Me.tableAnulaciones_Auxiliares.Anulada_HandyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVieneDeLaDivisionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.VieneDeLaDivisionColumn)
-        End Function
-
-        Public Sub SetVieneDeLaDivisionNull()
-            Me(Me.tableAnulaciones_Auxiliares.VieneDeLaDivisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVieneDeLaSeparacionNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.VieneDeLaSeparacionColumn)
-        End Function
-
-        Public Sub SetVieneDeLaSeparacionNull()
-            Me(Me.tableAnulaciones_Auxiliares.VieneDeLaSeparacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_ReferenciaComandaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Num_ReferenciaComandaColumn)
-        End Function
-
-        Public Sub SetNum_ReferenciaComandaNull()
-            Me(Me.tableAnulaciones_Auxiliares.Num_ReferenciaComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.Num_DocumentoColumn)
-        End Function
-
-        Public Sub SetNum_DocumentoNull()
-            Me(Me.tableAnulaciones_Auxiliares.Num_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSubmesaNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.SubmesaColumn)
-        End Function
-
-        Public Sub SetSubmesaNull()
-            Me(Me.tableAnulaciones_Auxiliares.SubmesaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotalNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.TotalColumn)
-        End Function
-
-        Public Sub SetTotalNull()
-            Me(Me.tableAnulaciones_Auxiliares.TotalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerieTpvNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.SerieTpvColumn)
-        End Function
-
-        Public Sub SetSerieTpvNull()
-            Me(Me.tableAnulaciones_Auxiliares.SerieTpvColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroDocNull() As Boolean
-            Return Me.IsNull(Me.tableAnulaciones_Auxiliares.NumeroDocColumn)
-        End Function
-
-        Public Sub SetNumeroDocNull()
-            Me(Me.tableAnulaciones_Auxiliares.NumeroDocColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Anulaciones_AuxiliaresRowChangeEvent

@@ -397,57 +397,9 @@ Partial Public Class DsAperturasCajon
             Return Me.IsNull(Me.tableAperturasCajon.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableAperturasCajon.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableAperturasCajon.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableAperturasCajon.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableAperturasCajon.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableAperturasCajon.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableAperturasCajon.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableAperturasCajon.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraNull() As Boolean
-            Return Me.IsNull(Me.tableAperturasCajon.HoraColumn)
-        End Function
-
-        Public Sub SetHoraNull()
-            Me(Me.tableAperturasCajon.HoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleadoNull() As Boolean
-            Return Me.IsNull(Me.tableAperturasCajon.EmpleadoColumn)
-        End Function
-
-        Public Sub SetEmpleadoNull()
-            Me(Me.tableAperturasCajon.EmpleadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOrigenNull() As Boolean
-            Return Me.IsNull(Me.tableAperturasCajon.OrigenColumn)
-        End Function
-
-        Public Sub SetOrigenNull()
-            Me(Me.tableAperturasCajon.OrigenColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class AperturasCajonRowChangeEvent

@@ -343,19 +343,6 @@ Partial Public Class DsArreglos
             End Set
         End Property
 
-        Public Property Modista() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableArreglos.ModistaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Modista' in table 'Arreglos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableArreglos.ModistaColumn) = value
-            End Set
-        End Property
-
         Public Property Codigo_Cliente() As Decimal
             Get
                 Try 
@@ -421,82 +408,13 @@ Partial Public Class DsArreglos
             End Set
         End Property
 
-        Public Property Pasado_A_Comanda() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableArreglos.Pasado_A_ComandaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pasado_A_Comanda' in table 'Arreglos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableArreglos.Pasado_A_ComandaColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArreglos.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsModistaNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos.ModistaColumn)
-        End Function
-
-        Public Sub SetModistaNull()
-            Me(Me.tableArreglos.ModistaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableArreglos.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombre_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableArreglos.Nombre_ClienteColumn)
         End Function
 
-        Public Sub SetNombre_ClienteNull()
-            Me(Me.tableArreglos.Nombre_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableArreglos.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableArreglos.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_EntregaNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos.Fecha_EntregaColumn)
-        End Function
-
-        Public Sub SetFecha_EntregaNull()
-            Me(Me.tableArreglos.Fecha_EntregaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEstadoNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos.EstadoColumn)
-        End Function
-
-        Public Sub SetEstadoNull()
-            Me(Me.tableArreglos.EstadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPasado_A_ComandaNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos.Pasado_A_ComandaColumn)
-        End Function
-
-        Public Sub SetPasado_A_ComandaNull()
-            Me(Me.tableArreglos.Pasado_A_ComandaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ArreglosRowChangeEvent
@@ -823,61 +741,13 @@ Partial Public Class DsArreglos
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos_Lineas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArreglos_Lineas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableArreglos_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos_Lineas.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableArreglos_Lineas.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableArreglos_Lineas.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableArreglos_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableArreglos_Lineas.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableArreglos_Lineas.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_ManualNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos_Lineas.Precio_ManualColumn)
-        End Function
-
-        Public Sub SetPrecio_ManualNull()
-            Me(Me.tableArreglos_Lineas.Precio_ManualColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsObservacionesNull() As Boolean
-            Return Me.IsNull(Me.tableArreglos_Lineas.ObservacionesColumn)
-        End Function
-
-        Public Sub SetObservacionesNull()
-            Me(Me.tableArreglos_Lineas.ObservacionesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Arreglos_LineasRowChangeEvent

@@ -7612,37 +7612,9 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tableModifPrecioUnArticulo.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tableModifPrecioUnArticulo.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableModifPrecioUnArticulo.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableModifPrecioUnArticulo.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP5_Proporcion_9Null() As Boolean
-            Return Me.IsNull(Me.tableModifPrecioUnArticulo.PVP5_Proporcion_9Column)
-        End Function
-
-        Public Sub SetPVP5_Proporcion_9Null()
-            Me(Me.tableModifPrecioUnArticulo.PVP5_Proporcion_9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableModifPrecioUnArticulo.ArticuloColumn)
-        End Function
-
-        Public Sub SetArticuloNull()
-            Me(Me.tableModifPrecioUnArticulo.ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ModifPrecioUnArticuloRowChangeEvent
@@ -7780,77 +7752,9 @@ Partial Public Class DsArticulos
 
     Partial Public Class Articulos_EscandallosRow
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Escandallos.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_Escandallos.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Escandallos.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableArticulos_Escandallos.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Escandallos.ArticuloColumn)
-        End Function
-
-        Public Sub SetArticuloNull()
-            Me(Me.tableArticulos_Escandallos.ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Escandallos.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableArticulos_Escandallos.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Escandallos.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableArticulos_Escandallos.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPMCNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Escandallos.PMCColumn)
-        End Function
-
-        Public Sub SetPMCNull()
-            Me(Me.tableArticulos_Escandallos.PMCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUPCNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Escandallos.UPCColumn)
-        End Function
-
-        Public Sub SetUPCNull()
-            Me(Me.tableArticulos_Escandallos.UPCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_A_PMCNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Escandallos.Total_A_PMCColumn)
-        End Function
-
-        Public Sub SetTotal_A_PMCNull()
-            Me(Me.tableArticulos_Escandallos.Total_A_PMCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_A_UPCNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Escandallos.Total_A_UPCColumn)
-        End Function
-
-        Public Sub SetTotal_A_UPCNull()
-            Me(Me.tableArticulos_Escandallos.Total_A_UPCColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_EscandallosRowChangeEvent
@@ -8643,85 +8547,9 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_PreciosPactados.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableArticulos_PreciosPactados.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableArticulos_PreciosPactados.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ProveedorNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.Codigo_ProveedorColumn)
-        End Function
-
-        Public Sub SetCodigo_ProveedorNull()
-            Me(Me.tableArticulos_PreciosPactados.Codigo_ProveedorColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_PreciosPactados.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableArticulos_PreciosPactados.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDtoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.DtoColumn)
-        End Function
-
-        Public Sub SetDtoNull()
-            Me(Me.tableArticulos_PreciosPactados.DtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUds_RegaladasNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.Uds_RegaladasColumn)
-        End Function
-
-        Public Sub SetUds_RegaladasNull()
-            Me(Me.tableArticulos_PreciosPactados.Uds_RegaladasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIntervalo_Uds_RegaladasNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.Intervalo_Uds_RegaladasColumn)
-        End Function
-
-        Public Sub SetIntervalo_Uds_RegaladasNull()
-            Me(Me.tableArticulos_PreciosPactados.Intervalo_Uds_RegaladasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_InicialNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.Fecha_InicialColumn)
-        End Function
-
-        Public Sub SetFecha_InicialNull()
-            Me(Me.tableArticulos_PreciosPactados.Fecha_InicialColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_FinalNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PreciosPactados.Fecha_FinalColumn)
-        End Function
-
-        Public Sub SetFecha_FinalNull()
-            Me(Me.tableArticulos_PreciosPactados.Fecha_FinalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_PreciosPactadosRowChangeEvent
@@ -8888,14 +8716,6 @@ Partial Public Class DsArticulos
                 Me(Me.tableArticulos_Alternativos.CodigoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Alternativos.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_Alternativos.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_AlternativosRowChangeEvent
@@ -9222,61 +9042,13 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Coeficientes.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_Coeficientes.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Coeficientes.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableArticulos_Coeficientes.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Coeficientes.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableArticulos_Coeficientes.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCoeficienteNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Coeficientes.CoeficienteColumn)
         End Function
-
-        Public Sub SetCoeficienteNull()
-            Me(Me.tableArticulos_Coeficientes.CoeficienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUPCNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Coeficientes.UPCColumn)
-        End Function
-
-        Public Sub SetUPCNull()
-            Me(Me.tableArticulos_Coeficientes.UPCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUDtoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Coeficientes.UDtoColumn)
-        End Function
-
-        Public Sub SetUDtoNull()
-            Me(Me.tableArticulos_Coeficientes.UDtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUltimaFechaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Coeficientes.UltimaFechaColumn)
-        End Function
-
-        Public Sub SetUltimaFechaNull()
-            Me(Me.tableArticulos_Coeficientes.UltimaFechaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_CoeficientesRowChangeEvent
@@ -9722,102 +9494,6 @@ Partial Public Class DsArticulos
                 Me(Me.tableArticulos_TarifasFactur.Comision5Column) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_TarifasFactur.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableArticulos_TarifasFactur.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_TarifaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Codigo_TarifaColumn)
-        End Function
-
-        Public Sub SetCodigo_TarifaNull()
-            Me(Me.tableArticulos_TarifasFactur.Codigo_TarifaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_Sin_IVANull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Precio_Sin_IVAColumn)
-        End Function
-
-        Public Sub SetPrecio_Sin_IVANull()
-            Me(Me.tableArticulos_TarifasFactur.Precio_Sin_IVAColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_Con_IVANull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Precio_Con_IVAColumn)
-        End Function
-
-        Public Sub SetPrecio_Con_IVANull()
-            Me(Me.tableArticulos_TarifasFactur.Precio_Con_IVAColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto1Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Dto1Column)
-        End Function
-
-        Public Sub SetDto1Null()
-            Me(Me.tableArticulos_TarifasFactur.Dto1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto2Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Dto2Column)
-        End Function
-
-        Public Sub SetDto2Null()
-            Me(Me.tableArticulos_TarifasFactur.Dto2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComision1Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Comision1Column)
-        End Function
-
-        Public Sub SetComision1Null()
-            Me(Me.tableArticulos_TarifasFactur.Comision1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComision2Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Comision2Column)
-        End Function
-
-        Public Sub SetComision2Null()
-            Me(Me.tableArticulos_TarifasFactur.Comision2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComision3Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Comision3Column)
-        End Function
-
-        Public Sub SetComision3Null()
-            Me(Me.tableArticulos_TarifasFactur.Comision3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComision4Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Comision4Column)
-        End Function
-
-        Public Sub SetComision4Null()
-            Me(Me.tableArticulos_TarifasFactur.Comision4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComision5Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TarifasFactur.Comision5Column)
-        End Function
-
-        Public Sub SetComision5Null()
-            Me(Me.tableArticulos_TarifasFactur.Comision5Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_TarifasFacturRowChangeEvent
@@ -10385,142 +10061,6 @@ Partial Public Class DsArticulos
                 Me(Me.tableArticulos_TyC.CodigoAlternativoBDPColumn) = value
             End Set
         End Property
-
-        Public Function IsArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.ArticuloColumn)
-        End Function
-
-        Public Sub SetArticuloNull()
-            Me(Me.tableArticulos_TyC.ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsD1Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.D1Column)
-        End Function
-
-        Public Sub SetD1Null()
-            Me(Me.tableArticulos_TyC.D1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsD2Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.D2Column)
-        End Function
-
-        Public Sub SetD2Null()
-            Me(Me.tableArticulos_TyC.D2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsD3Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.D3Column)
-        End Function
-
-        Public Sub SetD3Null()
-            Me(Me.tableArticulos_TyC.D3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP1Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.PVP1Column)
-        End Function
-
-        Public Sub SetPVP1Null()
-            Me(Me.tableArticulos_TyC.PVP1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP2Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.PVP2Column)
-        End Function
-
-        Public Sub SetPVP2Null()
-            Me(Me.tableArticulos_TyC.PVP2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP3Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.PVP3Column)
-        End Function
-
-        Public Sub SetPVP3Null()
-            Me(Me.tableArticulos_TyC.PVP3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP4Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.PVP4Column)
-        End Function
-
-        Public Sub SetPVP4Null()
-            Me(Me.tableArticulos_TyC.PVP4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP5Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.PVP5Column)
-        End Function
-
-        Public Sub SetPVP5Null()
-            Me(Me.tableArticulos_TyC.PVP5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPReb1Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.PReb1Column)
-        End Function
-
-        Public Sub SetPReb1Null()
-            Me(Me.tableArticulos_TyC.PReb1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDtoReb1Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.DtoReb1Column)
-        End Function
-
-        Public Sub SetDtoReb1Null()
-            Me(Me.tableArticulos_TyC.DtoReb1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPReb2Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.PReb2Column)
-        End Function
-
-        Public Sub SetPReb2Null()
-            Me(Me.tableArticulos_TyC.PReb2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDtoReb2Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.DtoReb2Column)
-        End Function
-
-        Public Sub SetDtoReb2Null()
-            Me(Me.tableArticulos_TyC.DtoReb2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPReb3Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.PReb3Column)
-        End Function
-
-        Public Sub SetPReb3Null()
-            Me(Me.tableArticulos_TyC.PReb3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDtoReb3Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.DtoReb3Column)
-        End Function
-
-        Public Sub SetDtoReb3Null()
-            Me(Me.tableArticulos_TyC.DtoReb3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoAlternativoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.CodigoAlternativoColumn)
-        End Function
-
-        Public Sub SetCodigoAlternativoNull()
-            Me(Me.tableArticulos_TyC.CodigoAlternativoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoAlternativoBDPNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC.CodigoAlternativoBDPColumn)
-        End Function
-
-        Public Sub SetCodigoAlternativoBDPNull()
-            Me(Me.tableArticulos_TyC.CodigoAlternativoBDPColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_TyCRowChangeEvent
@@ -10687,14 +10227,6 @@ Partial Public Class DsArticulos
                 Me(Me.tableArticulos_TyC_Definicion.CodigoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Definicion.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_TyC_Definicion.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_TyC_DefinicionRowChangeEvent
@@ -11429,14 +10961,6 @@ Partial Public Class DsArticulos
                 Me(Me.tableArticulos_Alergias.CodigoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Alergias.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_Alergias.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_AlergiasRowChangeEvent
@@ -11991,19 +11515,6 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Property Coste() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableArticulos_TyC_Stock.CosteColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Coste' in table 'Articulos_TyC_Stock' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableArticulos_TyC_Stock.CosteColumn) = value
-            End Set
-        End Property
-
         Public Property Stock_Minimo() As Decimal
             Get
                 Try 
@@ -12030,149 +11541,41 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Function IsArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.ArticuloColumn)
-        End Function
-
-        Public Sub SetArticuloNull()
-            Me(Me.tableArticulos_TyC_Stock.ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAlmacenNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.AlmacenColumn)
-        End Function
-
-        Public Sub SetAlmacenNull()
-            Me(Me.tableArticulos_TyC_Stock.AlmacenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsD1Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.D1Column)
-        End Function
-
-        Public Sub SetD1Null()
-            Me(Me.tableArticulos_TyC_Stock.D1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsD2Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.D2Column)
-        End Function
-
-        Public Sub SetD2Null()
-            Me(Me.tableArticulos_TyC_Stock.D2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsD3Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.D3Column)
-        End Function
-
-        Public Sub SetD3Null()
-            Me(Me.tableArticulos_TyC_Stock.D3Column) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsUINull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.UIColumn)
         End Function
-
-        Public Sub SetUINull()
-            Me(Me.tableArticulos_TyC_Stock.UIColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsUCNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.UCColumn)
         End Function
 
-        Public Sub SetUCNull()
-            Me(Me.tableArticulos_TyC_Stock.UCColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsUVNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.UVColumn)
         End Function
-
-        Public Sub SetUVNull()
-            Me(Me.tableArticulos_TyC_Stock.UVColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsURINull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.URIColumn)
         End Function
 
-        Public Sub SetURINull()
-            Me(Me.tableArticulos_TyC_Stock.URIColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsURONull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.UROColumn)
         End Function
-
-        Public Sub SetURONull()
-            Me(Me.tableArticulos_TyC_Stock.UROColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsUTINull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.UTIColumn)
         End Function
 
-        Public Sub SetUTINull()
-            Me(Me.tableArticulos_TyC_Stock.UTIColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsUTONull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.UTOColumn)
         End Function
-
-        Public Sub SetUTONull()
-            Me(Me.tableArticulos_TyC_Stock.UTOColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsUFINull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.UFIColumn)
         End Function
 
-        Public Sub SetUFINull()
-            Me(Me.tableArticulos_TyC_Stock.UFIColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsUFONull() As Boolean
             Return Me.IsNull(Me.tableArticulos_TyC_Stock.UFOColumn)
         End Function
-
-        Public Sub SetUFONull()
-            Me(Me.tableArticulos_TyC_Stock.UFOColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSANull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.SAColumn)
-        End Function
-
-        Public Sub SetSANull()
-            Me(Me.tableArticulos_TyC_Stock.SAColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCosteNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.CosteColumn)
-        End Function
-
-        Public Sub SetCosteNull()
-            Me(Me.tableArticulos_TyC_Stock.CosteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStock_MinimoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.Stock_MinimoColumn)
-        End Function
-
-        Public Sub SetStock_MinimoNull()
-            Me(Me.tableArticulos_TyC_Stock.Stock_MinimoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsStock_MaximoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_TyC_Stock.Stock_MaximoColumn)
-        End Function
-
-        Public Sub SetStock_MaximoNull()
-            Me(Me.tableArticulos_TyC_Stock.Stock_MaximoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_TyC_StockRowChangeEvent
@@ -12481,14 +11884,6 @@ Partial Public Class DsArticulos
                 Me(Me.tableArticulos_PerfilSuplementos.CodigoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_PerfilSuplementos.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_PerfilSuplementos.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_PerfilSuplementosRowChangeEvent
@@ -12655,14 +12050,6 @@ Partial Public Class DsArticulos
                 Me(Me.tableArticulos_UltimosPrecios.CodigoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_UltimosPrecios.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableArticulos_UltimosPrecios.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_UltimosPreciosRowChangeEvent

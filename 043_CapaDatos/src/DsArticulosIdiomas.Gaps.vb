@@ -506,93 +506,37 @@ Partial Public Class DsArticulosIdiomas
             End Set
         End Property
 
-        Public Function IsArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.ArticuloColumn)
-        End Function
-
-        Public Sub SetArticuloNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDesc_Grafico_Lin1_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Desc_Grafico_Lin1_VendingColumn)
         End Function
-
-        Public Sub SetDesc_Grafico_Lin1_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Desc_Grafico_Lin1_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDesc_Grafico_Lin2_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Desc_Grafico_Lin2_VendingColumn)
         End Function
 
-        Public Sub SetDesc_Grafico_Lin2_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Desc_Grafico_Lin2_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDesc_Grafico_Lin3_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Desc_Grafico_Lin3_VendingColumn)
         End Function
-
-        Public Sub SetDesc_Grafico_Lin3_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Desc_Grafico_Lin3_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsRuta_Grafico_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Ruta_Grafico_VendingColumn)
         End Function
 
-        Public Sub SetRuta_Grafico_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Ruta_Grafico_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsColor_Fondo_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Color_Fondo_VendingColumn)
         End Function
-
-        Public Sub SetColor_Fondo_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Color_Fondo_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsColor_Letra1_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Color_Letra1_VendingColumn)
         End Function
 
-        Public Sub SetColor_Letra1_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Color_Letra1_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_AmpliadaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Descripcion_AmpliadaColumn)
-        End Function
-
-        Public Sub SetDescripcion_AmpliadaNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Descripcion_AmpliadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRuta_Grafico_Vending_GrandeNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Ruta_Grafico_Vending_GrandeColumn)
-        End Function
-
-        Public Sub SetRuta_Grafico_Vending_GrandeNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Ruta_Grafico_Vending_GrandeColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsColor_Precio_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Color_Precio_VendingColumn)
         End Function
 
-        Public Sub SetColor_Precio_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Color_Precio_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsColor_Borde_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Cabecera.Color_Borde_VendingColumn)
         End Function
-
-        Public Sub SetColor_Borde_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Cabecera.Color_Borde_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_Idiomas_CabeceraRowChangeEvent
@@ -986,32 +930,6 @@ Partial Public Class DsArticulosIdiomas
             End Set
         End Property
 
-        Public Property Codigo_Idioma() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableArticulos_Idiomas_Lineas.Codigo_IdiomaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Idioma' in table 'Articulos_Idiomas_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableArticulos_Idiomas_Lineas.Codigo_IdiomaColumn) = value
-            End Set
-        End Property
-
-        Public Property Descripcion_General() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_GeneralColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_General' in table 'Articulos_Idiomas_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_GeneralColumn) = value
-            End Set
-        End Property
-
         Public Property Descripcion_Proporcion_1() As String
             Get
                 Try 
@@ -1181,19 +1099,6 @@ Partial Public Class DsArticulosIdiomas
             End Set
         End Property
 
-        Public Property Descripcion_AmpliadaDos() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_AmpliadaDosColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_AmpliadaDos' in table 'Articulos_Idiomas_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_AmpliadaDosColumn) = value
-            End Set
-        End Property
-
         Public Property Descripcion_Adicional() As String
             Get
                 Try 
@@ -1207,157 +1112,17 @@ Partial Public Class DsArticulosIdiomas
             End Set
         End Property
 
-        Public Function IsArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.ArticuloColumn)
-        End Function
-
-        Public Sub SetArticuloNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_IdiomaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Codigo_IdiomaColumn)
-        End Function
-
-        Public Sub SetCodigo_IdiomaNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.Codigo_IdiomaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_GeneralNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_GeneralColumn)
-        End Function
-
-        Public Sub SetDescripcion_GeneralNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_GeneralColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_1Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_1Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_1Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_2Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_2Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_2Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_3Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_3Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_3Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_4Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_4Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_4Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_5Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_5Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_5Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_6Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_6Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_6Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_6Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_7Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_7Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_7Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_7Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_8Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_8Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_8Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_9Null() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_9Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_9Null()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_Proporcion_9Column) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDesc_Grafico_Lin1_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Desc_Grafico_Lin1_VendingColumn)
         End Function
-
-        Public Sub SetDesc_Grafico_Lin1_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.Desc_Grafico_Lin1_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDesc_Grafico_Lin2_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Desc_Grafico_Lin2_VendingColumn)
         End Function
 
-        Public Sub SetDesc_Grafico_Lin2_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.Desc_Grafico_Lin2_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDesc_Grafico_Lin3_VendingNull() As Boolean
             Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Desc_Grafico_Lin3_VendingColumn)
         End Function
-
-        Public Sub SetDesc_Grafico_Lin3_VendingNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.Desc_Grafico_Lin3_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_AmpliadaNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_AmpliadaColumn)
-        End Function
-
-        Public Sub SetDescripcion_AmpliadaNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_AmpliadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_AmpliadaDosNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_AmpliadaDosColumn)
-        End Function
-
-        Public Sub SetDescripcion_AmpliadaDosNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_AmpliadaDosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_AdicionalNull() As Boolean
-            Return Me.IsNull(Me.tableArticulos_Idiomas_Lineas.Descripcion_AdicionalColumn)
-        End Function
-
-        Public Sub SetDescripcion_AdicionalNull()
-            Me(Me.tableArticulos_Idiomas_Lineas.Descripcion_AdicionalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Articulos_Idiomas_LineasRowChangeEvent

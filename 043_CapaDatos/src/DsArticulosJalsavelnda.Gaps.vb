@@ -614,14 +614,6 @@ Partial Public Class DsArticulosJalsavelnda
                 Me(Me.tableVistaJalsavelndaArticulosPerfil.RutaGrafico_SyleNexColumn) = value
             End Set
         End Property
-
-        Public Function IsTieneProporcionesNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaArticulosPerfil.TieneProporcionesColumn)
-        End Function
-
-        Public Sub SetTieneProporcionesNull()
-            Me(Me.tableVistaJalsavelndaArticulosPerfil.TieneProporcionesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class VistaJalsavelndaArticulosPerfilRowChangeEvent
@@ -880,53 +872,13 @@ Partial Public Class DsArticulosJalsavelnda
             End Set
         End Property
 
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaDepartamentosPerfil.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tableVistaJalsavelndaDepartamentosPerfil.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPosicionNull() As Boolean
             Return Me.IsNull(Me.tableVistaJalsavelndaDepartamentosPerfil.PosicionColumn)
         End Function
 
-        Public Sub SetPosicionNull()
-            Me(Me.tableVistaJalsavelndaDepartamentosPerfil.PosicionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCod_DepartamentoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaDepartamentosPerfil.Cod_DepartamentoColumn)
-        End Function
-
-        Public Sub SetCod_DepartamentoNull()
-            Me(Me.tableVistaJalsavelndaDepartamentosPerfil.Cod_DepartamentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableVistaJalsavelndaDepartamentosPerfil.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableVistaJalsavelndaDepartamentosPerfil.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRuta_GraficoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaDepartamentosPerfil.Ruta_GraficoColumn)
-        End Function
-
-        Public Sub SetRuta_GraficoNull()
-            Me(Me.tableVistaJalsavelndaDepartamentosPerfil.Ruta_GraficoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCon_SubdepartamentosNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaDepartamentosPerfil.Con_SubdepartamentosColumn)
-        End Function
-
-        Public Sub SetCon_SubdepartamentosNull()
-            Me(Me.tableVistaJalsavelndaDepartamentosPerfil.Con_SubdepartamentosColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class VistaJalsavelndaDepartamentosPerfilRowChangeEvent
@@ -1135,19 +1087,6 @@ Partial Public Class DsArticulosJalsavelnda
             End Get
             Set
                 Me(Me.tableVistaJalsavelndaPlatosMenuPerfil.PerfilColumn) = value
-            End Set
-        End Property
-
-        Public Property CodigoMenu() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableVistaJalsavelndaPlatosMenuPerfil.CodigoMenuColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoMenu' in table 'VistaJalsavelndaPlatosMenuPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVistaJalsavelndaPlatosMenuPerfil.CodigoMenuColumn) = value
             End Set
         End Property
 
@@ -1540,19 +1479,6 @@ Partial Public Class DsArticulosJalsavelnda
             End Set
         End Property
 
-        Public Property NivelPlato() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.NivelPlatoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NivelPlato' in table 'VistaJalsavelndaGruposDeMenuPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.NivelPlatoColumn) = value
-            End Set
-        End Property
-
         Public Property Grafico() As String
             Get
                 Try 
@@ -1565,75 +1491,6 @@ Partial Public Class DsArticulosJalsavelnda
                 Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.GraficoColumn) = value
             End Set
         End Property
-
-        Public Property CodGrupo() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.CodGrupoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodGrupo' in table 'VistaJalsavelndaGruposDeMenuPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.CodGrupoColumn) = value
-            End Set
-        End Property
-
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaGruposDeMenuPerfil.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoAsocMenuNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaGruposDeMenuPerfil.CodigoAsocMenuColumn)
-        End Function
-
-        Public Sub SetCodigoAsocMenuNull()
-            Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.CodigoAsocMenuColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIndiceGrupoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaGruposDeMenuPerfil.IndiceGrupoColumn)
-        End Function
-
-        Public Sub SetIndiceGrupoNull()
-            Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.IndiceGrupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcionDelGrupoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaGruposDeMenuPerfil.DescripcionDelGrupoColumn)
-        End Function
-
-        Public Sub SetDescripcionDelGrupoNull()
-            Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.DescripcionDelGrupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNivelPlatoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaGruposDeMenuPerfil.NivelPlatoColumn)
-        End Function
-
-        Public Sub SetNivelPlatoNull()
-            Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.NivelPlatoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGraficoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaGruposDeMenuPerfil.GraficoColumn)
-        End Function
-
-        Public Sub SetGraficoNull()
-            Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.GraficoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodGrupoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaJalsavelndaGruposDeMenuPerfil.CodGrupoColumn)
-        End Function
-
-        Public Sub SetCodGrupoNull()
-            Me(Me.tableVistaJalsavelndaGruposDeMenuPerfil.CodGrupoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class VistaJalsavelndaGruposDeMenuPerfilRowChangeEvent

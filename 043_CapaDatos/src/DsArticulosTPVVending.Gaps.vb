@@ -1597,65 +1597,9 @@ Partial Public Class DsArticulosTPVVending
             Return Me.IsNull(Me.tableProporcionesVending.Cod_ArticuloColumn)
         End Function
 
-        Public Sub SetCod_ArticuloNull()
-            Me(Me.tableProporcionesVending.Cod_ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_ProporcionNull() As Boolean
-            Return Me.IsNull(Me.tableProporcionesVending.Num_ProporcionColumn)
-        End Function
-
-        Public Sub SetNum_ProporcionNull()
-            Me(Me.tableProporcionesVending.Num_ProporcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableProporcionesVending.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableProporcionesVending.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP1Null() As Boolean
-            Return Me.IsNull(Me.tableProporcionesVending.PVP1Column)
-        End Function
-
-        Public Sub SetPVP1Null()
-            Me(Me.tableProporcionesVending.PVP1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP2Null() As Boolean
-            Return Me.IsNull(Me.tableProporcionesVending.PVP2Column)
-        End Function
-
-        Public Sub SetPVP2Null()
-            Me(Me.tableProporcionesVending.PVP2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP3Null() As Boolean
-            Return Me.IsNull(Me.tableProporcionesVending.PVP3Column)
-        End Function
-
-        Public Sub SetPVP3Null()
-            Me(Me.tableProporcionesVending.PVP3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP4Null() As Boolean
-            Return Me.IsNull(Me.tableProporcionesVending.PVP4Column)
-        End Function
-
-        Public Sub SetPVP4Null()
-            Me(Me.tableProporcionesVending.PVP4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPVP5Null() As Boolean
-            Return Me.IsNull(Me.tableProporcionesVending.PVP5Column)
-        End Function
-
-        Public Sub SetPVP5Null()
-            Me(Me.tableProporcionesVending.PVP5Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ProporcionesVendingRowChangeEvent

@@ -534,19 +534,6 @@ Partial Public Class DsBalanzasAutoventa
             End Set
         End Property
 
-        Public Property Descripcion_Perfil() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableBalanzasAutoventa.Descripcion_PerfilColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_Perfil' in table 'BalanzasAutoventa' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBalanzasAutoventa.Descripcion_PerfilColumn) = value
-            End Set
-        End Property
-
         Public Property Tipo_Precio() As Decimal
             Get
                 Try 
@@ -742,19 +729,6 @@ Partial Public Class DsBalanzasAutoventa
             End Set
         End Property
 
-        Public Property ConVisor() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableBalanzasAutoventa.ConVisorColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ConVisor' in table 'BalanzasAutoventa' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBalanzasAutoventa.ConVisorColumn) = value
-            End Set
-        End Property
-
         Public Property Diseno_Etiquetas() As String
             Get
                 Try 
@@ -798,185 +772,13 @@ Partial Public Class DsBalanzasAutoventa
             Return Me.IsNull(Me.tableBalanzasAutoventa.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableBalanzasAutoventa.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableBalanzasAutoventa.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableBalanzasAutoventa.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_PerfilNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Codigo_PerfilColumn)
-        End Function
-
-        Public Sub SetCodigo_PerfilNull()
-            Me(Me.tableBalanzasAutoventa.Codigo_PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_PerfilNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Descripcion_PerfilColumn)
-        End Function
-
-        Public Sub SetDescripcion_PerfilNull()
-            Me(Me.tableBalanzasAutoventa.Descripcion_PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTipo_PrecioNull() As Boolean
             Return Me.IsNull(Me.tableBalanzasAutoventa.Tipo_PrecioColumn)
         End Function
-
-        Public Sub SetTipo_PrecioNull()
-            Me(Me.tableBalanzasAutoventa.Tipo_PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigito_Inicial_ActivacionNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Digito_Inicial_ActivacionColumn)
-        End Function
-
-        Public Sub SetDigito_Inicial_ActivacionNull()
-            Me(Me.tableBalanzasAutoventa.Digito_Inicial_ActivacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigito_Final_ActivacionNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Digito_Final_ActivacionColumn)
-        End Function
-
-        Public Sub SetDigito_Final_ActivacionNull()
-            Me(Me.tableBalanzasAutoventa.Digito_Final_ActivacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadena_ActivacionNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Cadena_ActivacionColumn)
-        End Function
-
-        Public Sub SetCadena_ActivacionNull()
-            Me(Me.tableBalanzasAutoventa.Cadena_ActivacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigito_Inicial_UnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Digito_Inicial_UnidadesColumn)
-        End Function
-
-        Public Sub SetDigito_Inicial_UnidadesNull()
-            Me(Me.tableBalanzasAutoventa.Digito_Inicial_UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigito_Final_UnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Digito_Final_UnidadesColumn)
-        End Function
-
-        Public Sub SetDigito_Final_UnidadesNull()
-            Me(Me.tableBalanzasAutoventa.Digito_Final_UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigito_Inicial_ArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Digito_Inicial_ArticuloColumn)
-        End Function
-
-        Public Sub SetDigito_Inicial_ArticuloNull()
-            Me(Me.tableBalanzasAutoventa.Digito_Inicial_ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigito_Final_ArticulosNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Digito_Final_ArticulosColumn)
-        End Function
-
-        Public Sub SetDigito_Final_ArticulosNull()
-            Me(Me.tableBalanzasAutoventa.Digito_Final_ArticulosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigito_Inicial_ImporteNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Digito_Inicial_ImporteColumn)
-        End Function
-
-        Public Sub SetDigito_Inicial_ImporteNull()
-            Me(Me.tableBalanzasAutoventa.Digito_Inicial_ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigito_Final_ImporteNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Digito_Final_ImporteColumn)
-        End Function
-
-        Public Sub SetDigito_Final_ImporteNull()
-            Me(Me.tableBalanzasAutoventa.Digito_Final_ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImpresoraNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.ImpresoraColumn)
-        End Function
-
-        Public Sub SetImpresoraNull()
-            Me(Me.tableBalanzasAutoventa.ImpresoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEAN_13Null() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.EAN_13Column)
-        End Function
-
-        Public Sub SetEAN_13Null()
-            Me(Me.tableBalanzasAutoventa.EAN_13Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAltoImagenNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.AltoImagenColumn)
-        End Function
-
-        Public Sub SetAltoImagenNull()
-            Me(Me.tableBalanzasAutoventa.AltoImagenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnchoImagenNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.AnchoImagenColumn)
-        End Function
-
-        Public Sub SetAnchoImagenNull()
-            Me(Me.tableBalanzasAutoventa.AnchoImagenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoVisualizacionNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.TipoVisualizacionColumn)
-        End Function
-
-        Public Sub SetTipoVisualizacionNull()
-            Me(Me.tableBalanzasAutoventa.TipoVisualizacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsConVisorNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.ConVisorColumn)
-        End Function
-
-        Public Sub SetConVisorNull()
-            Me(Me.tableBalanzasAutoventa.ConVisorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDiseno_EtiquetasNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Diseno_EtiquetasColumn)
-        End Function
-
-        Public Sub SetDiseno_EtiquetasNull()
-            Me(Me.tableBalanzasAutoventa.Diseno_EtiquetasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPassWordNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.PassWordColumn)
-        End Function
-
-        Public Sub SetPassWordNull()
-            Me(Me.tableBalanzasAutoventa.PassWordColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOpcion_SalirNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa.Opcion_SalirColumn)
-        End Function
-
-        Public Sub SetOpcion_SalirNull()
-            Me(Me.tableBalanzasAutoventa.Opcion_SalirColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class BalanzasAutoventaRowChangeEvent
@@ -1240,19 +1042,6 @@ Partial Public Class DsBalanzasAutoventa
             End Set
         End Property
 
-        Public Property Numero_Identificador() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableBalanzasAutoventa_Lineas.Numero_IdentificadorColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Numero_Identificador' in table 'BalanzasAutoventa_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBalanzasAutoventa_Lineas.Numero_IdentificadorColumn) = value
-            End Set
-        End Property
-
         Public Property Codigo_Articulo() As Decimal
             Get
                 Try 
@@ -1283,49 +1072,13 @@ Partial Public Class DsBalanzasAutoventa
             Return Me.IsNull(Me.tableBalanzasAutoventa_Lineas.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableBalanzasAutoventa_Lineas.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableBalanzasAutoventa_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPosicionNull() As Boolean
             Return Me.IsNull(Me.tableBalanzasAutoventa_Lineas.PosicionColumn)
         End Function
 
-        Public Sub SetPosicionNull()
-            Me(Me.tableBalanzasAutoventa_Lineas.PosicionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_IdentificadorNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa_Lineas.Numero_IdentificadorColumn)
-        End Function
-
-        Public Sub SetNumero_IdentificadorNull()
-            Me(Me.tableBalanzasAutoventa_Lineas.Numero_IdentificadorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableBalanzasAutoventa_Lineas.Codigo_ArticuloColumn)
-        End Function
-
-        Public Sub SetCodigo_ArticuloNull()
-            Me(Me.tableBalanzasAutoventa_Lineas.Codigo_ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableBalanzasAutoventa_Lineas.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableBalanzasAutoventa_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class BalanzasAutoventa_LineasRowChangeEvent

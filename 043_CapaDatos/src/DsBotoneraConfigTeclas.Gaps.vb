@@ -328,19 +328,6 @@ Partial Public Class DsBotoneraConfigTeclas
             End Set
         End Property
 
-        Public Property FuncionInterna() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPVConfigTeclas.FuncionInternaColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FuncionInterna' in table 'BotoneraTPVConfigTeclas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPVConfigTeclas.FuncionInternaColumn) = value
-            End Set
-        End Property
-
         Public Property Alt() As Boolean
             Get
                 Try 
@@ -392,62 +379,6 @@ Partial Public Class DsBotoneraConfigTeclas
                 Me(Me.tableBotoneraTPVConfigTeclas.KeyCodeColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoTerminalNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPVConfigTeclas.CodigoTerminalColumn)
-        End Function
-
-        Public Sub SetCodigoTerminalNull()
-            Me(Me.tableBotoneraTPVConfigTeclas.CodigoTerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFuncionNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPVConfigTeclas.FuncionColumn)
-        End Function
-
-        Public Sub SetFuncionNull()
-            Me(Me.tableBotoneraTPVConfigTeclas.FuncionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFuncionInternaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPVConfigTeclas.FuncionInternaColumn)
-        End Function
-
-        Public Sub SetFuncionInternaNull()
-            Me(Me.tableBotoneraTPVConfigTeclas.FuncionInternaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAltNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPVConfigTeclas.AltColumn)
-        End Function
-
-        Public Sub SetAltNull()
-            Me(Me.tableBotoneraTPVConfigTeclas.AltColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCtrlNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPVConfigTeclas.CtrlColumn)
-        End Function
-
-        Public Sub SetCtrlNull()
-            Me(Me.tableBotoneraTPVConfigTeclas.CtrlColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsShiftNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPVConfigTeclas.ShiftColumn)
-        End Function
-
-        Public Sub SetShiftNull()
-            Me(Me.tableBotoneraTPVConfigTeclas.ShiftColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKeyCodeNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPVConfigTeclas.KeyCodeColumn)
-        End Function
-
-        Public Sub SetKeyCodeNull()
-            Me(Me.tableBotoneraTPVConfigTeclas.KeyCodeColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class BotoneraTPVConfigTeclasRowChangeEvent

@@ -512,19 +512,6 @@ Partial Public Class DsBotoneraTPV
             End Set
         End Property
 
-        Public Property ColoFiltro() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPV.ColoFiltroColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ColoFiltro' in table 'BotoneraTPV' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPV.ColoFiltroColumn) = value
-            End Set
-        End Property
-
         Public Property Texto1() As String
             Get
                 Try 
@@ -551,19 +538,6 @@ Partial Public Class DsBotoneraTPV
             End Set
         End Property
 
-        Public Property FuncionInterna() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPV.FuncionInternaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FuncionInterna' in table 'BotoneraTPV' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPV.FuncionInternaColumn) = value
-            End Set
-        End Property
-
         Public Property CodTeclaProgramada() As String
             Get
                 Try 
@@ -576,110 +550,6 @@ Partial Public Class DsBotoneraTPV
                 Me(Me.tableBotoneraTPV.CodTeclaProgramadaColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoTerminalNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.CodigoTerminalColumn)
-        End Function
-
-        Public Sub SetCodigoTerminalNull()
-            Me(Me.tableBotoneraTPV.CodigoTerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableBotoneraTPV.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPaginaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.PaginaColumn)
-        End Function
-
-        Public Sub SetPaginaNull()
-            Me(Me.tableBotoneraTPV.PaginaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFilaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.FilaColumn)
-        End Function
-
-        Public Sub SetFilaNull()
-            Me(Me.tableBotoneraTPV.FilaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColumnaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.ColumnaColumn)
-        End Function
-
-        Public Sub SetColumnaNull()
-            Me(Me.tableBotoneraTPV.ColumnaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTamanyoHNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.TamanyoHColumn)
-        End Function
-
-        Public Sub SetTamanyoHNull()
-            Me(Me.tableBotoneraTPV.TamanyoHColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTamanyoWNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.TamanyoWColumn)
-        End Function
-
-        Public Sub SetTamanyoWNull()
-            Me(Me.tableBotoneraTPV.TamanyoWColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFuncionNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.FuncionColumn)
-        End Function
-
-        Public Sub SetFuncionNull()
-            Me(Me.tableBotoneraTPV.FuncionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColoFiltroNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.ColoFiltroColumn)
-        End Function
-
-        Public Sub SetColoFiltroNull()
-            Me(Me.tableBotoneraTPV.ColoFiltroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTexto1Null() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.Texto1Column)
-        End Function
-
-        Public Sub SetTexto1Null()
-            Me(Me.tableBotoneraTPV.Texto1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTexto2Null() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.Texto2Column)
-        End Function
-
-        Public Sub SetTexto2Null()
-            Me(Me.tableBotoneraTPV.Texto2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFuncionInternaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.FuncionInternaColumn)
-        End Function
-
-        Public Sub SetFuncionInternaNull()
-            Me(Me.tableBotoneraTPV.FuncionInternaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodTeclaProgramadaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV.CodTeclaProgramadaColumn)
-        End Function
-
-        Public Sub SetCodTeclaProgramadaNull()
-            Me(Me.tableBotoneraTPV.CodTeclaProgramadaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class BotoneraTPVRowChangeEvent
@@ -930,32 +800,6 @@ Partial Public Class DsBotoneraTPV
             End Set
         End Property
 
-        Public Property RellenarConTeclas() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPV_Cabecera.RellenarConTeclasColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'RellenarConTeclas' in table 'BotoneraTPV_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPV_Cabecera.RellenarConTeclasColumn) = value
-            End Set
-        End Property
-
-        Public Property EsBalanzaPC() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPV_Cabecera.EsBalanzaPCColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EsBalanzaPC' in table 'BotoneraTPV_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPV_Cabecera.EsBalanzaPCColumn) = value
-            End Set
-        End Property
-
         Public Property TipoBalanzaPC() As Decimal
             Get
                 Try 
@@ -981,54 +825,6 @@ Partial Public Class DsBotoneraTPV
                 Me(Me.tableBotoneraTPV_Cabecera.RutaLogoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoTerminalNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_Cabecera.CodigoTerminalColumn)
-        End Function
-
-        Public Sub SetCodigoTerminalNull()
-            Me(Me.tableBotoneraTPV_Cabecera.CodigoTerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_Cabecera.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableBotoneraTPV_Cabecera.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRellenarConTeclasNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_Cabecera.RellenarConTeclasColumn)
-        End Function
-
-        Public Sub SetRellenarConTeclasNull()
-            Me(Me.tableBotoneraTPV_Cabecera.RellenarConTeclasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEsBalanzaPCNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_Cabecera.EsBalanzaPCColumn)
-        End Function
-
-        Public Sub SetEsBalanzaPCNull()
-            Me(Me.tableBotoneraTPV_Cabecera.EsBalanzaPCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoBalanzaPCNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_Cabecera.TipoBalanzaPCColumn)
-        End Function
-
-        Public Sub SetTipoBalanzaPCNull()
-            Me(Me.tableBotoneraTPV_Cabecera.TipoBalanzaPCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRutaLogoNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_Cabecera.RutaLogoColumn)
-        End Function
-
-        Public Sub SetRutaLogoNull()
-            Me(Me.tableBotoneraTPV_Cabecera.RutaLogoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class BotoneraTPV_CabeceraRowChangeEvent
@@ -1253,19 +1049,6 @@ Partial Public Class DsBotoneraTPV
             Me.tableBotoneraTPV_TeclasProgramadas_Lineas = CType(Me.Table,BotoneraTPV_TeclasProgramadas_LineasDataTable)
         End Sub
 
-        Public Property CodigoTeclaProgramada() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.CodigoTeclaProgramadaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoTeclaProgramada' in table 'BotoneraTPV_TeclasProgramadas_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.CodigoTeclaProgramadaColumn) = value
-            End Set
-        End Property
-
         Public Property Linea() As Decimal
             Get
                 Try 
@@ -1291,93 +1074,6 @@ Partial Public Class DsBotoneraTPV
                 Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.FuncionColumn) = value
             End Set
         End Property
-
-        Public Property FuncionEsp() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.FuncionEspColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FuncionEsp' in table 'BotoneraTPV_TeclasProgramadas_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.FuncionEspColumn) = value
-            End Set
-        End Property
-
-        Public Property CadenaEntrada() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.CadenaEntradaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CadenaEntrada' in table 'BotoneraTPV_TeclasProgramadas_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.CadenaEntradaColumn) = value
-            End Set
-        End Property
-
-        Public Property LeerCalculadora() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.LeerCalculadoraColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LeerCalculadora' in table 'BotoneraTPV_TeclasProgramadas_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.LeerCalculadoraColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoTeclaProgramadaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.CodigoTeclaProgramadaColumn)
-        End Function
-
-        Public Sub SetCodigoTeclaProgramadaNull()
-            Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.CodigoTeclaProgramadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFuncionNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.FuncionColumn)
-        End Function
-
-        Public Sub SetFuncionNull()
-            Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.FuncionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFuncionEspNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.FuncionEspColumn)
-        End Function
-
-        Public Sub SetFuncionEspNull()
-            Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.FuncionEspColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadenaEntradaNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.CadenaEntradaColumn)
-        End Function
-
-        Public Sub SetCadenaEntradaNull()
-            Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.CadenaEntradaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLeerCalculadoraNull() As Boolean
-            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.LeerCalculadoraColumn)
-        End Function
-
-        Public Sub SetLeerCalculadoraNull()
-            Me(Me.tableBotoneraTPV_TeclasProgramadas_Lineas.LeerCalculadoraColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class BotoneraTPV_TeclasProgramadas_LineasRowChangeEvent

@@ -3122,14 +3122,6 @@ Partial Public Class DsCamareros
                 Me(Me.tableCamareros_AccesoInformes.CamareroColumn) = value
             End Set
         End Property
-
-        Public Function IsCamareroNull() As Boolean
-            Return Me.IsNull(Me.tableCamareros_AccesoInformes.CamareroColumn)
-        End Function
-
-        Public Sub SetCamareroNull()
-            Me(Me.tableCamareros_AccesoInformes.CamareroColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Camareros_AccesoInformesRowChangeEvent
@@ -3406,19 +3398,6 @@ Partial Public Class DsCamareros
             End Set
         End Property
 
-        Public Property CampoNumerico() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableCamareros_ExtrasControlPresencia.CampoNumericoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoNumerico' in table 'Camareros_ExtrasControlPresencia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCamareros_ExtrasControlPresencia.CampoNumericoColumn) = value
-            End Set
-        End Property
-
         Public Property CampoString() As String
             Get
                 Try 
@@ -3432,53 +3411,9 @@ Partial Public Class DsCamareros
             End Set
         End Property
 
-        Public Function IsCamareroNull() As Boolean
-            Return Me.IsNull(Me.tableCamareros_ExtrasControlPresencia.CamareroColumn)
-        End Function
-
-        Public Sub SetCamareroNull()
-            Me(Me.tableCamareros_ExtrasControlPresencia.CamareroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableCamareros_ExtrasControlPresencia.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableCamareros_ExtrasControlPresencia.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableCamareros_ExtrasControlPresencia.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableCamareros_ExtrasControlPresencia.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHorasNull() As Boolean
-            Return Me.IsNull(Me.tableCamareros_ExtrasControlPresencia.HorasColumn)
-        End Function
-
-        Public Sub SetHorasNull()
-            Me(Me.tableCamareros_ExtrasControlPresencia.HorasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCampoNumericoNull() As Boolean
-            Return Me.IsNull(Me.tableCamareros_ExtrasControlPresencia.CampoNumericoColumn)
-        End Function
-
-        Public Sub SetCampoNumericoNull()
-            Me(Me.tableCamareros_ExtrasControlPresencia.CampoNumericoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCampoStringNull() As Boolean
-            Return Me.IsNull(Me.tableCamareros_ExtrasControlPresencia.CampoStringColumn)
-        End Function
-
-        Public Sub SetCampoStringNull()
-            Me(Me.tableCamareros_ExtrasControlPresencia.CampoStringColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Camareros_ExtrasControlPresenciaRowChangeEvent

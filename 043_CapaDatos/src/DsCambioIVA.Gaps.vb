@@ -2986,22 +2986,6 @@ Partial Public Class DsCambioIVA
                 Me(Me.tableCambiosIVA_Cabecera.TodosSegunSeleccionColumn) = value
             End Set
         End Property
-
-        Public Function IsPasswordNull() As Boolean
-            Return Me.IsNull(Me.tableCambiosIVA_Cabecera.PasswordColumn)
-        End Function
-
-        Public Sub SetPasswordNull()
-            Me(Me.tableCambiosIVA_Cabecera.PasswordColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTodosSegunSeleccionNull() As Boolean
-            Return Me.IsNull(Me.tableCambiosIVA_Cabecera.TodosSegunSeleccionColumn)
-        End Function
-
-        Public Sub SetTodosSegunSeleccionNull()
-            Me(Me.tableCambiosIVA_Cabecera.TodosSegunSeleccionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class CambiosIVA_CabeceraRowChangeEvent

@@ -1434,32 +1434,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property IniC1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.IniC1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IniC1' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.IniC1Column) = value
-            End Set
-        End Property
-
-        Public Property FinC1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.FinC1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinC1' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.FinC1Column) = value
-            End Set
-        End Property
-
         Public Property Separadores() As Boolean
             Get
                 Try 
@@ -1512,19 +1486,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property CampoC1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.CampoC1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoC1' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.CampoC1Column) = value
-            End Set
-        End Property
-
         Public Property Registros() As Boolean
             Get
                 Try 
@@ -1574,19 +1535,6 @@ Partial Public Class DsCapturas
             End Get
             Set
                 Me(Me.tableDtCapturadores.LineaB1Column) = value
-            End Set
-        End Property
-
-        Public Property LineaC1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.LineaC1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaC1' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.LineaC1Column) = value
             End Set
         End Property
 
@@ -1707,32 +1655,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property IniC2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.IniC2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IniC2' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.IniC2Column) = value
-            End Set
-        End Property
-
-        Public Property FinC2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.FinC2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinC2' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.FinC2Column) = value
-            End Set
-        End Property
-
         Public Property Separadores2() As Boolean
             Get
                 Try 
@@ -1785,19 +1707,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property CampoC2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.CampoC2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoC2' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.CampoC2Column) = value
-            End Set
-        End Property
-
         Public Property Registros2() As Boolean
             Get
                 Try 
@@ -1847,19 +1756,6 @@ Partial Public Class DsCapturas
             End Get
             Set
                 Me(Me.tableDtCapturadores.LineaB2Column) = value
-            End Set
-        End Property
-
-        Public Property LineaC2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.LineaC2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaC2' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.LineaC2Column) = value
             End Set
         End Property
 
@@ -1980,32 +1876,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property IniC3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.IniC3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IniC3' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.IniC3Column) = value
-            End Set
-        End Property
-
-        Public Property FinC3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.FinC3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinC3' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.FinC3Column) = value
-            End Set
-        End Property
-
         Public Property Separadores3() As Boolean
             Get
                 Try 
@@ -2058,19 +1928,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property CampoC3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.CampoC3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoC3' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.CampoC3Column) = value
-            End Set
-        End Property
-
         Public Property Registros3() As Boolean
             Get
                 Try 
@@ -2120,19 +1977,6 @@ Partial Public Class DsCapturas
             End Get
             Set
                 Me(Me.tableDtCapturadores.LineaB3Column) = value
-            End Set
-        End Property
-
-        Public Property LineaC3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.LineaC3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaC3' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.LineaC3Column) = value
             End Set
         End Property
 
@@ -2526,32 +2370,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property IniC5() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.IniC5Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IniC5' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.IniC5Column) = value
-            End Set
-        End Property
-
-        Public Property FinC5() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.FinC5Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinC5' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.FinC5Column) = value
-            End Set
-        End Property
-
         Public Property Separadores5() As Boolean
             Get
                 Try 
@@ -2604,19 +2422,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property CampoC5() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.CampoC5Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoC5' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.CampoC5Column) = value
-            End Set
-        End Property
-
         Public Property Registros5() As Boolean
             Get
                 Try 
@@ -2666,19 +2471,6 @@ Partial Public Class DsCapturas
             End Get
             Set
                 Me(Me.tableDtCapturadores.LineaB5Column) = value
-            End Set
-        End Property
-
-        Public Property LineaC5() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.LineaC5Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaC5' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.LineaC5Column) = value
             End Set
         End Property
 
@@ -2799,32 +2591,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property IniC6() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.IniC6Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IniC6' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.IniC6Column) = value
-            End Set
-        End Property
-
-        Public Property FinC6() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.FinC6Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinC6' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.FinC6Column) = value
-            End Set
-        End Property
-
         Public Property Separadores6() As Boolean
             Get
                 Try 
@@ -2877,19 +2643,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property CampoC6() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.CampoC6Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoC6' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.CampoC6Column) = value
-            End Set
-        End Property
-
         Public Property Registros6() As Boolean
             Get
                 Try 
@@ -2939,19 +2692,6 @@ Partial Public Class DsCapturas
             End Get
             Set
                 Me(Me.tableDtCapturadores.LineaB6Column) = value
-            End Set
-        End Property
-
-        Public Property LineaC6() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.LineaC6Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaC6' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.LineaC6Column) = value
             End Set
         End Property
 
@@ -3072,32 +2812,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property IniC7() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.IniC7Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IniC7' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.IniC7Column) = value
-            End Set
-        End Property
-
-        Public Property FinC7() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.FinC7Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinC7' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.FinC7Column) = value
-            End Set
-        End Property
-
         Public Property Separadores7() As Boolean
             Get
                 Try 
@@ -3150,19 +2864,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property CampoC7() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.CampoC7Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoC7' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.CampoC7Column) = value
-            End Set
-        End Property
-
         Public Property Registros7() As Boolean
             Get
                 Try 
@@ -3212,19 +2913,6 @@ Partial Public Class DsCapturas
             End Get
             Set
                 Me(Me.tableDtCapturadores.LineaB7Column) = value
-            End Set
-        End Property
-
-        Public Property LineaC7() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.LineaC7Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaC7' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.LineaC7Column) = value
             End Set
         End Property
 
@@ -3345,32 +3033,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property IniC8() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.IniC8Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IniC8' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.IniC8Column) = value
-            End Set
-        End Property
-
-        Public Property FinC8() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.FinC8Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinC8' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.FinC8Column) = value
-            End Set
-        End Property
-
         Public Property Separadores8() As Boolean
             Get
                 Try 
@@ -3423,19 +3085,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property CampoC8() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.CampoC8Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoC8' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.CampoC8Column) = value
-            End Set
-        End Property
-
         Public Property Registros8() As Boolean
             Get
                 Try 
@@ -3485,19 +3134,6 @@ Partial Public Class DsCapturas
             End Get
             Set
                 Me(Me.tableDtCapturadores.LineaB8Column) = value
-            End Set
-        End Property
-
-        Public Property LineaC8() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.LineaC8Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaC8' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.LineaC8Column) = value
             End Set
         End Property
 
@@ -3618,32 +3254,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property IniC9() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.IniC9Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IniC9' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.IniC9Column) = value
-            End Set
-        End Property
-
-        Public Property FinC9() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.FinC9Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FinC9' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.FinC9Column) = value
-            End Set
-        End Property
-
         Public Property Separadores9() As Boolean
             Get
                 Try 
@@ -3693,19 +3303,6 @@ Partial Public Class DsCapturas
             End Get
             Set
                 Me(Me.tableDtCapturadores.CampoB9Column) = value
-            End Set
-        End Property
-
-        Public Property CampoC9() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.CampoC9Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CampoC9' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.CampoC9Column) = value
             End Set
         End Property
 
@@ -3761,19 +3358,6 @@ Partial Public Class DsCapturas
             End Set
         End Property
 
-        Public Property LineaC9() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableDtCapturadores.LineaC9Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaC9' in table 'DtCapturadores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDtCapturadores.LineaC9Column) = value
-            End Set
-        End Property
-
         Public Property Accion9() As Integer
             Get
                 Try 
@@ -3812,342 +3396,6 @@ Partial Public Class DsCapturas
                 Me(Me.tableDtCapturadores.FicheroRapport9Column) = value
             End Set
         End Property
-
-        Public Function IsFichero8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Fichero8Column)
-        End Function
-
-        Public Sub SetFichero8Null()
-            Me(Me.tableDtCapturadores.Fichero8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPosicion8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Posicion8Column)
-        End Function
-
-        Public Sub SetPosicion8Null()
-            Me(Me.tableDtCapturadores.Posicion8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIniA8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.IniA8Column)
-        End Function
-
-        Public Sub SetIniA8Null()
-            Me(Me.tableDtCapturadores.IniA8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFinA8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.FinA8Column)
-        End Function
-
-        Public Sub SetFinA8Null()
-            Me(Me.tableDtCapturadores.FinA8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIniB8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.IniB8Column)
-        End Function
-
-        Public Sub SetIniB8Null()
-            Me(Me.tableDtCapturadores.IniB8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFinB8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.FinB8Column)
-        End Function
-
-        Public Sub SetFinB8Null()
-            Me(Me.tableDtCapturadores.FinB8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIniC8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.IniC8Column)
-        End Function
-
-        Public Sub SetIniC8Null()
-            Me(Me.tableDtCapturadores.IniC8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFinC8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.FinC8Column)
-        End Function
-
-        Public Sub SetFinC8Null()
-            Me(Me.tableDtCapturadores.FinC8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSeparadores8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Separadores8Column)
-        End Function
-
-        Public Sub SetSeparadores8Null()
-            Me(Me.tableDtCapturadores.Separadores8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSeparador8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Separador8Column)
-        End Function
-
-        Public Sub SetSeparador8Null()
-            Me(Me.tableDtCapturadores.Separador8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCampoA8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.CampoA8Column)
-        End Function
-
-        Public Sub SetCampoA8Null()
-            Me(Me.tableDtCapturadores.CampoA8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCampoB8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.CampoB8Column)
-        End Function
-
-        Public Sub SetCampoB8Null()
-            Me(Me.tableDtCapturadores.CampoB8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCampoC8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.CampoC8Column)
-        End Function
-
-        Public Sub SetCampoC8Null()
-            Me(Me.tableDtCapturadores.CampoC8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRegistros8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Registros8Column)
-        End Function
-
-        Public Sub SetRegistros8Null()
-            Me(Me.tableDtCapturadores.Registros8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNLineasBloque8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.NLineasBloque8Column)
-        End Function
-
-        Public Sub SetNLineasBloque8Null()
-            Me(Me.tableDtCapturadores.NLineasBloque8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaA8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.LineaA8Column)
-        End Function
-
-        Public Sub SetLineaA8Null()
-            Me(Me.tableDtCapturadores.LineaA8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaB8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.LineaB8Column)
-        End Function
-
-        Public Sub SetLineaB8Null()
-            Me(Me.tableDtCapturadores.LineaB8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaC8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.LineaC8Column)
-        End Function
-
-        Public Sub SetLineaC8Null()
-            Me(Me.tableDtCapturadores.LineaC8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAccion8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Accion8Column)
-        End Function
-
-        Public Sub SetAccion8Null()
-            Me(Me.tableDtCapturadores.Accion8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRapport8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Rapport8Column)
-        End Function
-
-        Public Sub SetRapport8Null()
-            Me(Me.tableDtCapturadores.Rapport8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFicheroRapport8Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.FicheroRapport8Column)
-        End Function
-
-        Public Sub SetFicheroRapport8Null()
-            Me(Me.tableDtCapturadores.FicheroRapport8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFichero9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Fichero9Column)
-        End Function
-
-        Public Sub SetFichero9Null()
-            Me(Me.tableDtCapturadores.Fichero9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPosicion9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Posicion9Column)
-        End Function
-
-        Public Sub SetPosicion9Null()
-            Me(Me.tableDtCapturadores.Posicion9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIniA9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.IniA9Column)
-        End Function
-
-        Public Sub SetIniA9Null()
-            Me(Me.tableDtCapturadores.IniA9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFinA9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.FinA9Column)
-        End Function
-
-        Public Sub SetFinA9Null()
-            Me(Me.tableDtCapturadores.FinA9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIniB9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.IniB9Column)
-        End Function
-
-        Public Sub SetIniB9Null()
-            Me(Me.tableDtCapturadores.IniB9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFinB9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.FinB9Column)
-        End Function
-
-        Public Sub SetFinB9Null()
-            Me(Me.tableDtCapturadores.FinB9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIniC9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.IniC9Column)
-        End Function
-
-        Public Sub SetIniC9Null()
-            Me(Me.tableDtCapturadores.IniC9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFinC9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.FinC9Column)
-        End Function
-
-        Public Sub SetFinC9Null()
-            Me(Me.tableDtCapturadores.FinC9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSeparadores9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Separadores9Column)
-        End Function
-
-        Public Sub SetSeparadores9Null()
-            Me(Me.tableDtCapturadores.Separadores9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSeparador9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Separador9Column)
-        End Function
-
-        Public Sub SetSeparador9Null()
-            Me(Me.tableDtCapturadores.Separador9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCampoA9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.CampoA9Column)
-        End Function
-
-        Public Sub SetCampoA9Null()
-            Me(Me.tableDtCapturadores.CampoA9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCampoB9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.CampoB9Column)
-        End Function
-
-        Public Sub SetCampoB9Null()
-            Me(Me.tableDtCapturadores.CampoB9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCampoC9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.CampoC9Column)
-        End Function
-
-        Public Sub SetCampoC9Null()
-            Me(Me.tableDtCapturadores.CampoC9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRegistros9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Registros9Column)
-        End Function
-
-        Public Sub SetRegistros9Null()
-            Me(Me.tableDtCapturadores.Registros9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNLineasBloque9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.NLineasBloque9Column)
-        End Function
-
-        Public Sub SetNLineasBloque9Null()
-            Me(Me.tableDtCapturadores.NLineasBloque9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaA9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.LineaA9Column)
-        End Function
-
-        Public Sub SetLineaA9Null()
-            Me(Me.tableDtCapturadores.LineaA9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaB9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.LineaB9Column)
-        End Function
-
-        Public Sub SetLineaB9Null()
-            Me(Me.tableDtCapturadores.LineaB9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaC9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.LineaC9Column)
-        End Function
-
-        Public Sub SetLineaC9Null()
-            Me(Me.tableDtCapturadores.LineaC9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAccion9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Accion9Column)
-        End Function
-
-        Public Sub SetAccion9Null()
-            Me(Me.tableDtCapturadores.Accion9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRapport9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.Rapport9Column)
-        End Function
-
-        Public Sub SetRapport9Null()
-            Me(Me.tableDtCapturadores.Rapport9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFicheroRapport9Null() As Boolean
-            Return Me.IsNull(Me.tableDtCapturadores.FicheroRapport9Column)
-        End Function
-
-        Public Sub SetFicheroRapport9Null()
-            Me(Me.tableDtCapturadores.FicheroRapport9Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DtCapturadoresRowChangeEvent

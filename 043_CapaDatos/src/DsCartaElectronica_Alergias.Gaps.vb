@@ -366,54 +366,6 @@ Partial Public Class DsCartaElectronica_Alergias
                 Me(Me.tableCartaElectronica_Alergias.Ruta_IconoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableCartaElectronica_Alergias.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableCartaElectronica_Alergias.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Idioma1Null() As Boolean
-            Return Me.IsNull(Me.tableCartaElectronica_Alergias.Descripcion_Idioma1Column)
-        End Function
-
-        Public Sub SetDescripcion_Idioma1Null()
-            Me(Me.tableCartaElectronica_Alergias.Descripcion_Idioma1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Idioma2Null() As Boolean
-            Return Me.IsNull(Me.tableCartaElectronica_Alergias.Descripcion_Idioma2Column)
-        End Function
-
-        Public Sub SetDescripcion_Idioma2Null()
-            Me(Me.tableCartaElectronica_Alergias.Descripcion_Idioma2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Idioma3Null() As Boolean
-            Return Me.IsNull(Me.tableCartaElectronica_Alergias.Descripcion_Idioma3Column)
-        End Function
-
-        Public Sub SetDescripcion_Idioma3Null()
-            Me(Me.tableCartaElectronica_Alergias.Descripcion_Idioma3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Idioma4Null() As Boolean
-            Return Me.IsNull(Me.tableCartaElectronica_Alergias.Descripcion_Idioma4Column)
-        End Function
-
-        Public Sub SetDescripcion_Idioma4Null()
-            Me(Me.tableCartaElectronica_Alergias.Descripcion_Idioma4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRuta_IconoNull() As Boolean
-            Return Me.IsNull(Me.tableCartaElectronica_Alergias.Ruta_IconoColumn)
-        End Function
-
-        Public Sub SetRuta_IconoNull()
-            Me(Me.tableCartaElectronica_Alergias.Ruta_IconoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class CartaElectronica_AlergiasRowChangeEvent

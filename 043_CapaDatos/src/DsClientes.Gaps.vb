@@ -1563,19 +1563,6 @@ Partial Public Class DsClientes
             End Set
         End Property
 
-        Public Property [Alias]() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes.AliasColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Alias' in table 'Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes.AliasColumn) = value
-            End Set
-        End Property
-
         Public Property Direccion() As String
             Get
                 Try 
@@ -4201,14 +4188,6 @@ Partial Public Class DsClientes
                 Me(Me.tableClientes._AliasColumn) = value
             End Set
         End Property
-
-        Public Function Is_AliasNull() As Boolean
-            Return Me.IsNull(Me.tableClientes._AliasColumn)
-        End Function
-
-        Public Sub Set_AliasNull()
-            Me(Me.tableClientes._AliasColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ClientesRowChangeEvent
@@ -5627,19 +5606,6 @@ Partial Public Class DsClientes
             End Get
             Set
                 Me(Me.tableTpv_Clientes.Nombre_ComercialColumn) = value
-            End Set
-        End Property
-
-        Public Property [Alias]() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.AliasColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Alias' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.AliasColumn) = value
             End Set
         End Property
 
@@ -8061,110 +8027,6 @@ Partial Public Class DsClientes
             End Set
         End Property
 
-        Public Property Codigo_Zona_Envio() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.Codigo_Zona_EnvioColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Zona_Envio' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.Codigo_Zona_EnvioColumn) = value
-            End Set
-        End Property
-
-        Public Property Descripcion_Zona_Envio() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.Descripcion_Zona_EnvioColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_Zona_Envio' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.Descripcion_Zona_EnvioColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Oferta_Calle() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.Tipo_Oferta_CalleColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Oferta_Calle' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.Tipo_Oferta_CalleColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Precio_Oferta_Calle() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.Tipo_Precio_Oferta_CalleColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio_Oferta_Calle' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.Tipo_Precio_Oferta_CalleColumn) = value
-            End Set
-        End Property
-
-        Public Property Dto_Oferta_Calle() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.Dto_Oferta_CalleColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto_Oferta_Calle' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.Dto_Oferta_CalleColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Oferta_Zona() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.Tipo_Oferta_ZonaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Oferta_Zona' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.Tipo_Oferta_ZonaColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Precio_Oferta_Zona() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.Tipo_Precio_Oferta_ZonaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio_Oferta_Zona' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.Tipo_Precio_Oferta_ZonaColumn) = value
-            End Set
-        End Property
-
-        Public Property Dto_Oferta_Zona() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.Dto_Oferta_ZonaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto_Oferta_Zona' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.Dto_Oferta_ZonaColumn) = value
-            End Set
-        End Property
-
         Public Property Codigo_Zona() As Decimal
             Get
                 Try 
@@ -8227,19 +8089,6 @@ Partial Public Class DsClientes
             End Get
             Set
                 Me(Me.tableTpv_Clientes.Fecha_CaducidadTarjetaColumn) = value
-            End Set
-        End Property
-
-        Public Property EnviarDocumentacionPorEmail() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Clientes.EnviarDocumentacionPorEmailColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EnviarDocumentacionPorEmail' in table 'Tpv_Clientes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Clientes.EnviarDocumentacionPorEmailColumn) = value
             End Set
         End Property
 
@@ -8307,86 +8156,6 @@ Partial Public Class DsClientes
                 Me(Me.tableTpv_Clientes._AliasColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigo_Zona_EnvioNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Codigo_Zona_EnvioColumn)
-        End Function
-
-        Public Sub SetCodigo_Zona_EnvioNull()
-            Me(Me.tableTpv_Clientes.Codigo_Zona_EnvioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Zona_EnvioNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Descripcion_Zona_EnvioColumn)
-        End Function
-
-        Public Sub SetDescripcion_Zona_EnvioNull()
-            Me(Me.tableTpv_Clientes.Descripcion_Zona_EnvioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Oferta_CalleNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Tipo_Oferta_CalleColumn)
-        End Function
-
-        Public Sub SetTipo_Oferta_CalleNull()
-            Me(Me.tableTpv_Clientes.Tipo_Oferta_CalleColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Precio_Oferta_CalleNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Tipo_Precio_Oferta_CalleColumn)
-        End Function
-
-        Public Sub SetTipo_Precio_Oferta_CalleNull()
-            Me(Me.tableTpv_Clientes.Tipo_Precio_Oferta_CalleColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto_Oferta_CalleNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Dto_Oferta_CalleColumn)
-        End Function
-
-        Public Sub SetDto_Oferta_CalleNull()
-            Me(Me.tableTpv_Clientes.Dto_Oferta_CalleColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Oferta_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Tipo_Oferta_ZonaColumn)
-        End Function
-
-        Public Sub SetTipo_Oferta_ZonaNull()
-            Me(Me.tableTpv_Clientes.Tipo_Oferta_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Precio_Oferta_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Tipo_Precio_Oferta_ZonaColumn)
-        End Function
-
-        Public Sub SetTipo_Precio_Oferta_ZonaNull()
-            Me(Me.tableTpv_Clientes.Tipo_Precio_Oferta_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto_Oferta_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Dto_Oferta_ZonaColumn)
-        End Function
-
-        Public Sub SetDto_Oferta_ZonaNull()
-            Me(Me.tableTpv_Clientes.Dto_Oferta_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes.Codigo_ZonaColumn)
-        End Function
-
-        Public Sub SetCodigo_ZonaNull()
-            Me(Me.tableTpv_Clientes.Codigo_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function Is_AliasNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Clientes._AliasColumn)
-        End Function
-
-        Public Sub Set_AliasNull()
-            Me(Me.tableTpv_Clientes._AliasColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Tpv_ClientesRowChangeEvent
@@ -8903,159 +8672,13 @@ Partial Public Class DsClientes
             End Set
         End Property
 
-        Public Property Nombre_Agencia() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes_Delegaciones.Nombre_AgenciaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Agencia' in table 'Clientes_Delegaciones' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes_Delegaciones.Nombre_AgenciaColumn) = value
-            End Set
-        End Property
-
-        Public Property Persona_Contacto() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableClientes_Delegaciones.Persona_ContactoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Persona_Contacto' in table 'Clientes_Delegaciones' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableClientes_Delegaciones.Persona_ContactoColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableClientes_Delegaciones.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableClientes_Delegaciones.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDelegacionNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.DelegacionColumn)
-        End Function
-
-        Public Sub SetDelegacionNull()
-            Me(Me.tableClientes_Delegaciones.DelegacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tableClientes_Delegaciones.NombreColumn)
         End Function
 
-        Public Sub SetNombreNull()
-            Me(Me.tableClientes_Delegaciones.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDireccion1Null() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.Direccion1Column)
-        End Function
-
-        Public Sub SetDireccion1Null()
-            Me(Me.tableClientes_Delegaciones.Direccion1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDireccion2Null() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.Direccion2Column)
-        End Function
-
-        Public Sub SetDireccion2Null()
-            Me(Me.tableClientes_Delegaciones.Direccion2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_PostalNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.Codigo_PostalColumn)
-        End Function
-
-        Public Sub SetCodigo_PostalNull()
-            Me(Me.tableClientes_Delegaciones.Codigo_PostalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPoblacionNull() As Boolean
             Return Me.IsNull(Me.tableClientes_Delegaciones.PoblacionColumn)
         End Function
-
-        Public Sub SetPoblacionNull()
-            Me(Me.tableClientes_Delegaciones.PoblacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProvinciaNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.ProvinciaColumn)
-        End Function
-
-        Public Sub SetProvinciaNull()
-            Me(Me.tableClientes_Delegaciones.ProvinciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono1Null() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.Telefono1Column)
-        End Function
-
-        Public Sub SetTelefono1Null()
-            Me(Me.tableClientes_Delegaciones.Telefono1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono2Null() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.Telefono2Column)
-        End Function
-
-        Public Sub SetTelefono2Null()
-            Me(Me.tableClientes_Delegaciones.Telefono2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFaxNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.FaxColumn)
-        End Function
-
-        Public Sub SetFaxNull()
-            Me(Me.tableClientes_Delegaciones.FaxColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsE_MailNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.E_MailColumn)
-        End Function
-
-        Public Sub SetE_MailNull()
-            Me(Me.tableClientes_Delegaciones.E_MailColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_AgenciaNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.Codigo_AgenciaColumn)
-        End Function
-
-        Public Sub SetCodigo_AgenciaNull()
-            Me(Me.tableClientes_Delegaciones.Codigo_AgenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_AgenciaNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.Nombre_AgenciaColumn)
-        End Function
-
-        Public Sub SetNombre_AgenciaNull()
-            Me(Me.tableClientes_Delegaciones.Nombre_AgenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPersona_ContactoNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_Delegaciones.Persona_ContactoColumn)
-        End Function
-
-        Public Sub SetPersona_ContactoNull()
-            Me(Me.tableClientes_Delegaciones.Persona_ContactoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Clientes_DelegacionesRowChangeEvent
@@ -9382,61 +9005,9 @@ Partial Public Class DsClientes
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PersonasContacto.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableClientes_PersonasContacto.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PersonasContacto.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableClientes_PersonasContacto.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tableClientes_PersonasContacto.NombreColumn)
         End Function
-
-        Public Sub SetNombreNull()
-            Me(Me.tableClientes_PersonasContacto.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCargoNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PersonasContacto.CargoColumn)
-        End Function
-
-        Public Sub SetCargoNull()
-            Me(Me.tableClientes_PersonasContacto.CargoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono1Null() As Boolean
-            Return Me.IsNull(Me.tableClientes_PersonasContacto.Telefono1Column)
-        End Function
-
-        Public Sub SetTelefono1Null()
-            Me(Me.tableClientes_PersonasContacto.Telefono1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono2Null() As Boolean
-            Return Me.IsNull(Me.tableClientes_PersonasContacto.Telefono2Column)
-        End Function
-
-        Public Sub SetTelefono2Null()
-            Me(Me.tableClientes_PersonasContacto.Telefono2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsE_mailNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PersonasContacto.E_mailColumn)
-        End Function
-
-        Public Sub SetE_mailNull()
-            Me(Me.tableClientes_PersonasContacto.E_mailColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Clientes_PersonasContactoRowChangeEvent
@@ -9834,86 +9405,6 @@ Partial Public Class DsClientes
                 Me(Me.tableClientes_PreciosPactadosArticulos.Porcen_ComisionColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableClientes_PreciosPactadosArticulos.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableClientes_PreciosPactadosArticulos.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.ArticuloColumn)
-        End Function
-
-        Public Sub SetArticuloNull()
-            Me(Me.tableClientes_PreciosPactadosArticulos.ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_Sin_IvaNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.Precio_Sin_IvaColumn)
-        End Function
-
-        Public Sub SetPrecio_Sin_IvaNull()
-            Me(Me.tableClientes_PreciosPactadosArticulos.Precio_Sin_IvaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_Con_IvaNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.Precio_Con_IvaColumn)
-        End Function
-
-        Public Sub SetPrecio_Con_IvaNull()
-            Me(Me.tableClientes_PreciosPactadosArticulos.Precio_Con_IvaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto1Null() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.Dto1Column)
-        End Function
-
-        Public Sub SetDto1Null()
-            Me(Me.tableClientes_PreciosPactadosArticulos.Dto1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto2Null() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.Dto2Column)
-        End Function
-
-        Public Sub SetDto2Null()
-            Me(Me.tableClientes_PreciosPactadosArticulos.Dto2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_InicialNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.Fecha_InicialColumn)
-        End Function
-
-        Public Sub SetFecha_InicialNull()
-            Me(Me.tableClientes_PreciosPactadosArticulos.Fecha_InicialColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_FinalNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.Fecha_FinalColumn)
-        End Function
-
-        Public Sub SetFecha_FinalNull()
-            Me(Me.tableClientes_PreciosPactadosArticulos.Fecha_FinalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPorcen_ComisionNull() As Boolean
-            Return Me.IsNull(Me.tableClientes_PreciosPactadosArticulos.Porcen_ComisionColumn)
-        End Function
-
-        Public Sub SetPorcen_ComisionNull()
-            Me(Me.tableClientes_PreciosPactadosArticulos.Porcen_ComisionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Clientes_PreciosPactadosArticulosRowChangeEvent
@@ -10201,19 +9692,6 @@ Partial Public Class DsClientes
             End Set
         End Property
 
-        Public Property Limite_Credito_Diario() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableCliente_Empleados.Limite_Credito_DiarioColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Limite_Credito_Diario' in table 'Cliente_Empleados' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableCliente_Empleados.Limite_Credito_DiarioColumn) = value
-            End Set
-        End Property
-
         Public Property Fecha() As Date
             Get
                 Try 
@@ -10240,61 +9718,13 @@ Partial Public Class DsClientes
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableCliente_Empleados.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableCliente_Empleados.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableCliente_Empleados.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableCliente_Empleados.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleadoNull() As Boolean
-            Return Me.IsNull(Me.tableCliente_Empleados.EmpleadoColumn)
-        End Function
-
-        Public Sub SetEmpleadoNull()
-            Me(Me.tableCliente_Empleados.EmpleadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tableCliente_Empleados.NombreColumn)
         End Function
 
-        Public Sub SetNombreNull()
-            Me(Me.tableCliente_Empleados.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLimite_Credito_DiarioNull() As Boolean
-            Return Me.IsNull(Me.tableCliente_Empleados.Limite_Credito_DiarioColumn)
-        End Function
-
-        Public Sub SetLimite_Credito_DiarioNull()
-            Me(Me.tableCliente_Empleados.Limite_Credito_DiarioColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableCliente_Empleados.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableCliente_Empleados.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableCliente_Empleados.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableCliente_Empleados.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Cliente_EmpleadosRowChangeEvent

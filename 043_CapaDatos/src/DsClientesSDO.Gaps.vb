@@ -533,32 +533,6 @@ Partial Public Class DsClientesSDO
             End Set
         End Property
 
-        Public Property Codigo_Zona_Envio() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ClientesSD.Codigo_Zona_EnvioColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Zona_Envio' in table 'Tpv_ClientesSD' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ClientesSD.Codigo_Zona_EnvioColumn) = value
-            End Set
-        End Property
-
-        Public Property Descripcion_Zona_Envio() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ClientesSD.Descripcion_Zona_EnvioColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_Zona_Envio' in table 'Tpv_ClientesSD' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ClientesSD.Descripcion_Zona_EnvioColumn) = value
-            End Set
-        End Property
-
         Public Property Codigo_Postal_Envio() As String
             Get
                 Try 
@@ -712,84 +686,6 @@ Partial Public Class DsClientesSDO
             End Get
             Set
                 Me(Me.tableTpv_ClientesSD.Nota_Ultimo_Pedido4Column) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Oferta_Calle() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ClientesSD.Tipo_Oferta_CalleColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Oferta_Calle' in table 'Tpv_ClientesSD' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ClientesSD.Tipo_Oferta_CalleColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Precio_Oferta_Calle() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ClientesSD.Tipo_Precio_Oferta_CalleColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio_Oferta_Calle' in table 'Tpv_ClientesSD' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ClientesSD.Tipo_Precio_Oferta_CalleColumn) = value
-            End Set
-        End Property
-
-        Public Property Dto_Oferta_Calle() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ClientesSD.Dto_Oferta_CalleColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto_Oferta_Calle' in table 'Tpv_ClientesSD' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ClientesSD.Dto_Oferta_CalleColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Oferta_Zona() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ClientesSD.Tipo_Oferta_ZonaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Oferta_Zona' in table 'Tpv_ClientesSD' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ClientesSD.Tipo_Oferta_ZonaColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Precio_Oferta_Zona() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ClientesSD.Tipo_Precio_Oferta_ZonaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio_Oferta_Zona' in table 'Tpv_ClientesSD' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ClientesSD.Tipo_Precio_Oferta_ZonaColumn) = value
-            End Set
-        End Property
-
-        Public Property Dto_Oferta_Zona() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ClientesSD.Dto_Oferta_ZonaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto_Oferta_Zona' in table 'Tpv_ClientesSD' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ClientesSD.Dto_Oferta_ZonaColumn) = value
             End Set
         End Property
 
@@ -1130,78 +1026,6 @@ Partial Public Class DsClientesSDO
                 Me(Me.tableTpv_ClientesSD.Nombre_Fiscal_LargoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigo_Zona_EnvioNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Codigo_Zona_EnvioColumn)
-        End Function
-
-        Public Sub SetCodigo_Zona_EnvioNull()
-            Me(Me.tableTpv_ClientesSD.Codigo_Zona_EnvioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Zona_EnvioNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Descripcion_Zona_EnvioColumn)
-        End Function
-
-        Public Sub SetDescripcion_Zona_EnvioNull()
-            Me(Me.tableTpv_ClientesSD.Descripcion_Zona_EnvioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Oferta_CalleNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Tipo_Oferta_CalleColumn)
-        End Function
-
-        Public Sub SetTipo_Oferta_CalleNull()
-            Me(Me.tableTpv_ClientesSD.Tipo_Oferta_CalleColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Precio_Oferta_CalleNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Tipo_Precio_Oferta_CalleColumn)
-        End Function
-
-        Public Sub SetTipo_Precio_Oferta_CalleNull()
-            Me(Me.tableTpv_ClientesSD.Tipo_Precio_Oferta_CalleColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto_Oferta_CalleNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Dto_Oferta_CalleColumn)
-        End Function
-
-        Public Sub SetDto_Oferta_CalleNull()
-            Me(Me.tableTpv_ClientesSD.Dto_Oferta_CalleColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Oferta_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Tipo_Oferta_ZonaColumn)
-        End Function
-
-        Public Sub SetTipo_Oferta_ZonaNull()
-            Me(Me.tableTpv_ClientesSD.Tipo_Oferta_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Precio_Oferta_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Tipo_Precio_Oferta_ZonaColumn)
-        End Function
-
-        Public Sub SetTipo_Precio_Oferta_ZonaNull()
-            Me(Me.tableTpv_ClientesSD.Tipo_Precio_Oferta_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto_Oferta_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Dto_Oferta_ZonaColumn)
-        End Function
-
-        Public Sub SetDto_Oferta_ZonaNull()
-            Me(Me.tableTpv_ClientesSD.Dto_Oferta_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ClientesSD.Codigo_ZonaColumn)
-        End Function
-
-        Public Sub SetCodigo_ZonaNull()
-            Me(Me.tableTpv_ClientesSD.Codigo_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Tpv_ClientesSDRowChangeEvent

@@ -3140,45 +3140,6 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Property Numero_Comanda() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableSD_Comandas.Numero_ComandaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Numero_Comanda' in table 'SD_Comandas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSD_Comandas.Numero_ComandaColumn) = value
-            End Set
-        End Property
-
-        Public Property Codigo_Repartidor() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableSD_Comandas.Codigo_RepartidorColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Repartidor' in table 'SD_Comandas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSD_Comandas.Codigo_RepartidorColumn) = value
-            End Set
-        End Property
-
-        Public Property Nombre_Repartidor() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSD_Comandas.Nombre_RepartidorColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Repartidor' in table 'SD_Comandas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSD_Comandas.Nombre_RepartidorColumn) = value
-            End Set
-        End Property
-
         Public Property Codigo_Cliente_SD() As Decimal
             Get
                 Try 
@@ -3215,19 +3176,6 @@ Partial Public Class DsComandas
             End Get
             Set
                 Me(Me.tableSD_Comandas.Codigo_ZonaColumn) = value
-            End Set
-        End Property
-
-        Public Property Nombre_Zona() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSD_Comandas.Nombre_ZonaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Zona' in table 'SD_Comandas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSD_Comandas.Nombre_ZonaColumn) = value
             End Set
         End Property
 
@@ -3347,22 +3295,6 @@ Partial Public Class DsComandas
                 Me(Me.tableSD_Comandas.HoraEjecucionColumn) = value
             End Set
         End Property
-
-        Public Function IsNombre_RepartidorNull() As Boolean
-            Return Me.IsNull(Me.tableSD_Comandas.Nombre_RepartidorColumn)
-        End Function
-
-        Public Sub SetNombre_RepartidorNull()
-            Me(Me.tableSD_Comandas.Nombre_RepartidorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_ZonaNull() As Boolean
-            Return Me.IsNull(Me.tableSD_Comandas.Nombre_ZonaColumn)
-        End Function
-
-        Public Sub SetNombre_ZonaNull()
-            Me(Me.tableSD_Comandas.Nombre_ZonaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class SD_ComandasRowChangeEvent
@@ -5876,19 +5808,6 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Property Terminal_Slip() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableComandas_Cabecera.Terminal_SlipColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal_Slip' in table 'Comandas_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableComandas_Cabecera.Terminal_SlipColumn) = value
-            End Set
-        End Property
-
         Public Property Numero_Saltos_Slip() As Decimal
             Get
                 Try 
@@ -7016,101 +6935,13 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableComandas_Comentarios.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalon_BarraNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.Salon_BarraColumn)
-        End Function
-
-        Public Sub SetSalon_BarraNull()
-            Me(Me.tableComandas_Comentarios.Salon_BarraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.Numero_ReferenciaColumn)
-        End Function
-
-        Public Sub SetNumero_ReferenciaNull()
-            Me(Me.tableComandas_Comentarios.Numero_ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Comentarios.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableComandas_Comentarios.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_ComandasNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.Linea_ComandasColumn)
-        End Function
-
-        Public Sub SetLinea_ComandasNull()
-            Me(Me.tableComandas_Comentarios.Linea_ComandasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_DesgloseNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.Tipo_DesgloseColumn)
-        End Function
-
-        Public Sub SetTipo_DesgloseNull()
-            Me(Me.tableComandas_Comentarios.Tipo_DesgloseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_DesgloseNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.Linea_DesgloseColumn)
-        End Function
-
-        Public Sub SetLinea_DesgloseNull()
-            Me(Me.tableComandas_Comentarios.Linea_DesgloseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableComandas_Comentarios.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableComandas_Comentarios.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Comentarios.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableComandas_Comentarios.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableComandas_Comentarios.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGUID_ItemNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Comentarios.GUID_ItemColumn)
-        End Function
-
-        Public Sub SetGUID_ItemNull()
-            Me(Me.tableComandas_Comentarios.GUID_ItemColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Comandas_ComentariosRowChangeEvent
@@ -7658,133 +7489,13 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableComandas_Fastfood.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalon_BarraNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.Salon_BarraColumn)
-        End Function
-
-        Public Sub SetSalon_BarraNull()
-            Me(Me.tableComandas_Fastfood.Salon_BarraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.Numero_ReferenciaColumn)
-        End Function
-
-        Public Sub SetNumero_ReferenciaNull()
-            Me(Me.tableComandas_Fastfood.Numero_ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Fastfood.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableComandas_Fastfood.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_ComandaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.Linea_ComandaColumn)
-        End Function
-
-        Public Sub SetLinea_ComandaNull()
-            Me(Me.tableComandas_Fastfood.Linea_ComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableComandas_Fastfood.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMitadNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.MitadColumn)
-        End Function
-
-        Public Sub SetMitadNull()
-            Me(Me.tableComandas_Fastfood.MitadColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableComandas_Fastfood.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Fastfood.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableComandas_Fastfood.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableComandas_Fastfood.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEs_fijoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.Es_fijoColumn)
-        End Function
-
-        Public Sub SetEs_fijoNull()
-            Me(Me.tableComandas_Fastfood.Es_fijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUds_Impre_CocinaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.Uds_Impre_CocinaColumn)
-        End Function
-
-        Public Sub SetUds_Impre_CocinaNull()
-            Me(Me.tableComandas_Fastfood.Uds_Impre_CocinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_Para_DesgloseNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.Precio_Para_DesgloseColumn)
-        End Function
-
-        Public Sub SetPrecio_Para_DesgloseNull()
-            Me(Me.tableComandas_Fastfood.Precio_Para_DesgloseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGUID_ItemNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.GUID_ItemColumn)
-        End Function
-
-        Public Sub SetGUID_ItemNull()
-            Me(Me.tableComandas_Fastfood.GUID_ItemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComprobante_EmitidoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.Comprobante_EmitidoColumn)
-        End Function
-
-        Public Sub SetComprobante_EmitidoNull()
-            Me(Me.tableComandas_Fastfood.Comprobante_EmitidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_AparcadaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Fastfood.Linea_AparcadaColumn)
-        End Function
-
-        Public Sub SetLinea_AparcadaNull()
-            Me(Me.tableComandas_Fastfood.Linea_AparcadaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Comandas_FastfoodRowChangeEvent
@@ -8187,85 +7898,9 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableComandas_LotesNSerie.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalon_BarraNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.Salon_BarraColumn)
-        End Function
-
-        Public Sub SetSalon_BarraNull()
-            Me(Me.tableComandas_LotesNSerie.Salon_BarraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.Numero_ReferenciaColumn)
-        End Function
-
-        Public Sub SetNumero_ReferenciaNull()
-            Me(Me.tableComandas_LotesNSerie.Numero_ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableComandas_LotesNSerie.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableComandas_LotesNSerie.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableComandas_LotesNSerie.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSublineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.SublineaColumn)
-        End Function
-
-        Public Sub SetSublineaNull()
-            Me(Me.tableComandas_LotesNSerie.SublineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableComandas_LotesNSerie.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableComandas_LotesNSerie.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLoteNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.LoteColumn)
-        End Function
-
-        Public Sub SetLoteNull()
-            Me(Me.tableComandas_LotesNSerie.LoteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsN_SerieNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_LotesNSerie.N_SerieColumn)
-        End Function
-
-        Public Sub SetN_SerieNull()
-            Me(Me.tableComandas_LotesNSerie.N_SerieColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Comandas_LotesNSerieRowChangeEvent
@@ -8932,173 +8567,13 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableComandas_Menus.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalon_BarraNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Salon_BarraColumn)
-        End Function
-
-        Public Sub SetSalon_BarraNull()
-            Me(Me.tableComandas_Menus.Salon_BarraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Numero_ReferenciaColumn)
-        End Function
-
-        Public Sub SetNumero_ReferenciaNull()
-            Me(Me.tableComandas_Menus.Numero_ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Menus.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableComandas_Menus.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_ComandaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Linea_ComandaColumn)
-        End Function
-
-        Public Sub SetLinea_ComandaNull()
-            Me(Me.tableComandas_Menus.Linea_ComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableComandas_Menus.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIndexGrupoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.IndexGrupoColumn)
-        End Function
-
-        Public Sub SetIndexGrupoNull()
-            Me(Me.tableComandas_Menus.IndexGrupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableComandas_Menus.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Menus.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableComandas_Menus.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableComandas_Menus.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSuplementoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.SuplementoColumn)
-        End Function
-
-        Public Sub SetSuplementoNull()
-            Me(Me.tableComandas_Menus.SuplementoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPMCNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.PMCColumn)
-        End Function
-
-        Public Sub SetPMCNull()
-            Me(Me.tableComandas_Menus.PMCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUPCNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.UPCColumn)
-        End Function
-
-        Public Sub SetUPCNull()
-            Me(Me.tableComandas_Menus.UPCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImp_AuxNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Imp_AuxColumn)
-        End Function
-
-        Public Sub SetImp_AuxNull()
-            Me(Me.tableComandas_Menus.Imp_AuxColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNivel_ImpresionNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Nivel_ImpresionColumn)
-        End Function
-
-        Public Sub SetNivel_ImpresionNull()
-            Me(Me.tableComandas_Menus.Nivel_ImpresionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUds_Impre_CocinaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Uds_Impre_CocinaColumn)
-        End Function
-
-        Public Sub SetUds_Impre_CocinaNull()
-            Me(Me.tableComandas_Menus.Uds_Impre_CocinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_Para_DesgloseNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Precio_Para_DesgloseColumn)
-        End Function
-
-        Public Sub SetPrecio_Para_DesgloseNull()
-            Me(Me.tableComandas_Menus.Precio_Para_DesgloseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGUID_ItemNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.GUID_ItemColumn)
-        End Function
-
-        Public Sub SetGUID_ItemNull()
-            Me(Me.tableComandas_Menus.GUID_ItemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComprobante_EmitidoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Comprobante_EmitidoColumn)
-        End Function
-
-        Public Sub SetComprobante_EmitidoNull()
-            Me(Me.tableComandas_Menus.Comprobante_EmitidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_AparcadaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Linea_AparcadaColumn)
-        End Function
-
-        Public Sub SetLinea_AparcadaNull()
-            Me(Me.tableComandas_Menus.Linea_AparcadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_CocinaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Menus.Descripcion_CocinaColumn)
-        End Function
-
-        Public Sub SetDescripcion_CocinaNull()
-            Me(Me.tableComandas_Menus.Descripcion_CocinaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Comandas_MenusRowChangeEvent
@@ -9765,173 +9240,17 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableComandas_Packs.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalon_BarraNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Salon_BarraColumn)
-        End Function
-
-        Public Sub SetSalon_BarraNull()
-            Me(Me.tableComandas_Packs.Salon_BarraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Numero_ReferenciaColumn)
-        End Function
-
-        Public Sub SetNumero_ReferenciaNull()
-            Me(Me.tableComandas_Packs.Numero_ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Packs.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableComandas_Packs.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_ComandaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Linea_ComandaColumn)
-        End Function
-
-        Public Sub SetLinea_ComandaNull()
-            Me(Me.tableComandas_Packs.Linea_ComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableComandas_Packs.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGrupoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.GrupoColumn)
-        End Function
-
-        Public Sub SetGrupoNull()
-            Me(Me.tableComandas_Packs.GrupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableComandas_Packs.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Packs.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableComandas_Packs.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableComandas_Packs.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Packs.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableComandas_Packs.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSuplementoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.SuplementoColumn)
-        End Function
-
-        Public Sub SetSuplementoNull()
-            Me(Me.tableComandas_Packs.SuplementoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Total_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_LineaNull()
-            Me(Me.tableComandas_Packs.Total_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSumarPrecioNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.SumarPrecioColumn)
-        End Function
-
-        Public Sub SetSumarPrecioNull()
-            Me(Me.tableComandas_Packs.SumarPrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUds_Impre_CocinaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Uds_Impre_CocinaColumn)
-        End Function
-
-        Public Sub SetUds_Impre_CocinaNull()
-            Me(Me.tableComandas_Packs.Uds_Impre_CocinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_Para_DesgloseNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Precio_Para_DesgloseColumn)
-        End Function
-
-        Public Sub SetPrecio_Para_DesgloseNull()
-            Me(Me.tableComandas_Packs.Precio_Para_DesgloseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGUID_ItemNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.GUID_ItemColumn)
-        End Function
-
-        Public Sub SetGUID_ItemNull()
-            Me(Me.tableComandas_Packs.GUID_ItemColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_TicketNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Descripcion_TicketColumn)
-        End Function
-
-        Public Sub SetDescripcion_TicketNull()
-            Me(Me.tableComandas_Packs.Descripcion_TicketColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_CocinaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Descripcion_CocinaColumn)
-        End Function
-
-        Public Sub SetDescripcion_CocinaNull()
-            Me(Me.tableComandas_Packs.Descripcion_CocinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComprobante_EmitidoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Comprobante_EmitidoColumn)
-        End Function
-
-        Public Sub SetComprobante_EmitidoNull()
-            Me(Me.tableComandas_Packs.Comprobante_EmitidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_AparcadaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Packs.Linea_AparcadaColumn)
-        End Function
-
-        Public Sub SetLinea_AparcadaNull()
-            Me(Me.tableComandas_Packs.Linea_AparcadaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Comandas_PacksRowChangeEvent
@@ -10430,117 +9749,17 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableComandas_Tratamientos.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalon_BarraNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.Salon_BarraColumn)
-        End Function
-
-        Public Sub SetSalon_BarraNull()
-            Me(Me.tableComandas_Tratamientos.Salon_BarraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.Numero_ReferenciaColumn)
-        End Function
-
-        Public Sub SetNumero_ReferenciaNull()
-            Me(Me.tableComandas_Tratamientos.Numero_ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Tratamientos.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableComandas_Tratamientos.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_ComandaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.Linea_ComandaColumn)
-        End Function
-
-        Public Sub SetLinea_ComandaNull()
-            Me(Me.tableComandas_Tratamientos.Linea_ComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableComandas_Tratamientos.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableComandas_Tratamientos.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Tratamientos.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableComandas_Tratamientos.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableComandas_Tratamientos.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Tratamientos.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableComandas_Tratamientos.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.Total_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_LineaNull()
-            Me(Me.tableComandas_Tratamientos.Total_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_Para_DesgloseNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.Precio_Para_DesgloseColumn)
-        End Function
-
-        Public Sub SetPrecio_Para_DesgloseNull()
-            Me(Me.tableComandas_Tratamientos.Precio_Para_DesgloseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComprobante_EmitidoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.Comprobante_EmitidoColumn)
-        End Function
-
-        Public Sub SetComprobante_EmitidoNull()
-            Me(Me.tableComandas_Tratamientos.Comprobante_EmitidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_AparcadaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Tratamientos.Linea_AparcadaColumn)
-        End Function
-
-        Public Sub SetLinea_AparcadaNull()
-            Me(Me.tableComandas_Tratamientos.Linea_AparcadaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Comandas_TratamientosRowChangeEvent
@@ -11110,141 +10329,13 @@ Partial Public Class DsComandas
             End Set
         End Property
 
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableComandas_Pagos.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalon_BarraNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.Salon_BarraColumn)
-        End Function
-
-        Public Sub SetSalon_BarraNull()
-            Me(Me.tableComandas_Pagos.Salon_BarraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.Numero_ReferenciaColumn)
-        End Function
-
-        Public Sub SetNumero_ReferenciaNull()
-            Me(Me.tableComandas_Pagos.Numero_ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Pagos.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableComandas_Pagos.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableComandas_Pagos.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.HoraColumn)
-        End Function
-
-        Public Sub SetHoraNull()
-            Me(Me.tableComandas_Pagos.HoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsForma_PagoNull() As Boolean
             Return Me.IsNull(Me.tableComandas_Pagos.Forma_PagoColumn)
         End Function
-
-        Public Sub SetForma_PagoNull()
-            Me(Me.tableComandas_Pagos.Forma_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableComandas_Pagos.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIdPagoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.IdPagoColumn)
-        End Function
-
-        Public Sub SetIdPagoNull()
-            Me(Me.tableComandas_Pagos.IdPagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEstadoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.EstadoColumn)
-        End Function
-
-        Public Sub SetEstadoNull()
-            Me(Me.tableComandas_Pagos.EstadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleadoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.EmpleadoColumn)
-        End Function
-
-        Public Sub SetEmpleadoNull()
-            Me(Me.tableComandas_Pagos.EmpleadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEntregadoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.EntregadoColumn)
-        End Function
-
-        Public Sub SetEntregadoNull()
-            Me(Me.tableComandas_Pagos.EntregadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCambioNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.CambioColumn)
-        End Function
-
-        Public Sub SetCambioNull()
-            Me(Me.tableComandas_Pagos.CambioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMetaInfoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.MetaInfoColumn)
-        End Function
-
-        Public Sub SetMetaInfoNull()
-            Me(Me.tableComandas_Pagos.MetaInfoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOrigenNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.OrigenColumn)
-        End Function
-
-        Public Sub SetOrigenNull()
-            Me(Me.tableComandas_Pagos.OrigenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsForma_Pago_DestinoNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.Forma_Pago_DestinoColumn)
-        End Function
-
-        Public Sub SetForma_Pago_DestinoNull()
-            Me(Me.tableComandas_Pagos.Forma_Pago_DestinoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDevolucionNull() As Boolean
-            Return Me.IsNull(Me.tableComandas_Pagos.DevolucionColumn)
-        End Function
-
-        Public Sub SetDevolucionNull()
-            Me(Me.tableComandas_Pagos.DevolucionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Comandas_PagosRowChangeEvent

@@ -396,19 +396,6 @@ Partial Public Class DsConfigAndroid
             End Set
         End Property
 
-        Public Property Grupo_Activo() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Handys_GrupoDeTrabajo.Grupo_ActivoColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Grupo_Activo' in table 'Config_Handys_GrupoDeTrabajo' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Handys_GrupoDeTrabajo.Grupo_ActivoColumn) = value
-            End Set
-        End Property
-
         Public Property Num_Perfil_DepArt() As Decimal
             Get
                 Try 
@@ -681,19 +668,6 @@ Partial Public Class DsConfigAndroid
                 Me(Me.tableConfig_Handys_GrupoDeTrabajo.Utilizar_FormasDePago_DelTpvColumn) = value
             End Set
         End Property
-
-        Public Property Permitir_Cobrar() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Handys_GrupoDeTrabajo.Permitir_CobrarColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Permitir_Cobrar' in table 'Config_Handys_GrupoDeTrabajo' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Handys_GrupoDeTrabajo.Permitir_CobrarColumn) = value
-            End Set
-        End Property
     End Class
 
     Public Class Config_Handys_GrupoDeTrabajoRowChangeEvent
@@ -868,34 +842,6 @@ Partial Public Class DsConfigAndroid
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConfig_Android_FormasPago.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_Android_FormasPago.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodGrupoTrabajoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Android_FormasPago.CodGrupoTrabajoColumn)
-        End Function
-
-        Public Sub SetCodGrupoTrabajoNull()
-            Me(Me.tableConfig_Android_FormasPago.CodGrupoTrabajoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Android_FormasPago.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableConfig_Android_FormasPago.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFormaDePagoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Android_FormasPago.FormaDePagoColumn)
-        End Function
-
-        Public Sub SetFormaDePagoNull()
-            Me(Me.tableConfig_Android_FormasPago.FormaDePagoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_Android_FormasPagoRowChangeEvent
@@ -1217,19 +1163,6 @@ Partial Public Class DsConfigAndroid
             End Get
             Set
                 Me(Me.tableConfig_Android.IP_EscuchaColumn) = value
-            End Set
-        End Property
-
-        Public Property Puerto_Notificaciones() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Android.Puerto_NotificacionesColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Puerto_Notificaciones' in table 'Config_Android' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Android.Puerto_NotificacionesColumn) = value
             End Set
         End Property
 
@@ -1594,19 +1527,6 @@ Partial Public Class DsConfigAndroid
             End Get
             Set
                 Me(Me.tableConfig_Android.Activar_Modo_DemoColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Comunicacion() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Android.Tipo_ComunicacionColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Comunicacion' in table 'Config_Android' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Android.Tipo_ComunicacionColumn) = value
             End Set
         End Property
     End Class

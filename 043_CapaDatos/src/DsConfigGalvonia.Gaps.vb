@@ -897,136 +897,6 @@ Partial Public Class DsConfigGalvonia
             End Set
         End Property
 
-        Public Property Puerto_Serie() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Puerto_SerieColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Puerto_Serie' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Puerto_SerieColumn) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy1() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy1Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy1' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy1Column) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy2() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy2Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy2' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy2Column) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy3() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy3Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy3' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy3Column) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy4() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy4Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy4' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy4Column) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy5() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy5Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy5' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy5Column) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy6() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy6Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy6' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy6Column) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy7() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy7Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy7' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy7Column) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy8() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy8Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy8' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy8Column) = value
-            End Set
-        End Property
-
-        Public Property Num_Serie_Handy9() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Num_Serie_Handy9Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Serie_Handy9' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Num_Serie_Handy9Column) = value
-            End Set
-        End Property
-
         Public Property Grupo_Obligatorio1() As Decimal
             Get
                 Try 
@@ -1258,71 +1128,6 @@ Partial Public Class DsConfigGalvonia
             End Get
             Set
                 Me(Me.tableConfig_Galvonia.Camarero_Obligatorio9Column) = value
-            End Set
-        End Property
-
-        Public Property Printer_Station1() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Printer_Station1Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Printer_Station1' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Printer_Station1Column) = value
-            End Set
-        End Property
-
-        Public Property Printer_Station2() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Printer_Station2Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Printer_Station2' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Printer_Station2Column) = value
-            End Set
-        End Property
-
-        Public Property Printer_Station3() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Printer_Station3Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Printer_Station3' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Printer_Station3Column) = value
-            End Set
-        End Property
-
-        Public Property Printer_Station4() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Printer_Station4Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Printer_Station4' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Printer_Station4Column) = value
-            End Set
-        End Property
-
-        Public Property Printer_Station5() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.Printer_Station5Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Printer_Station5' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.Printer_Station5Column) = value
             End Set
         End Property
 
@@ -2236,19 +2041,6 @@ Partial Public Class DsConfigGalvonia
             End Set
         End Property
 
-        Public Property ForzadoSol() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Galvonia.ForzadoSolColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ForzadoSol' in table 'Config_Galvonia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Galvonia.ForzadoSolColumn) = value
-            End Set
-        End Property
-
         Public Property G1_Descripcion() As String
             Get
                 Try 
@@ -2661,14 +2453,6 @@ Partial Public Class DsConfigGalvonia
                 Me(Me.tablePlantilla_Galvonia.CodigoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_Galvonia.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tablePlantilla_Galvonia.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Plantilla_GalvoniaRowChangeEvent
@@ -2821,27 +2605,6 @@ Partial Public Class DsConfigGalvonia
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tablePlantilla_Galvonia_Lineas = CType(Me.Table,Plantilla_Galvonia_LineasDataTable)
-        End Sub
-
-        Public Property CodPlantilla() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tablePlantilla_Galvonia_Lineas.CodPlantillaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodPlantilla' in table 'Plantilla_Galvonia_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePlantilla_Galvonia_Lineas.CodPlantillaColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodPlantillaNull() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_Galvonia_Lineas.CodPlantillaColumn)
-        End Function
-
-        Public Sub SetCodPlantillaNull()
-            Me(Me.tablePlantilla_Galvonia_Lineas.CodPlantillaColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 

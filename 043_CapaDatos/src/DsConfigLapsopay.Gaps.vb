@@ -366,54 +366,6 @@ Partial Public Class DsConfigLapsopay
                 Me(Me.tableConfig_Lapsopay.FicheroCSVColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Lapsopay.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_Lapsopay.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivar_LapsopayNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Lapsopay.Activar_LapsopayColumn)
-        End Function
-
-        Public Sub SetActivar_LapsopayNull()
-            Me(Me.tableConfig_Lapsopay.Activar_LapsopayColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTerminal_EscuchaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Lapsopay.Terminal_EscuchaColumn)
-        End Function
-
-        Public Sub SetTerminal_EscuchaNull()
-            Me(Me.tableConfig_Lapsopay.Terminal_EscuchaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPuerto_EscuchaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Lapsopay.Puerto_EscuchaColumn)
-        End Function
-
-        Public Sub SetPuerto_EscuchaNull()
-            Me(Me.tableConfig_Lapsopay.Puerto_EscuchaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFP_LapsopayNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Lapsopay.FP_LapsopayColumn)
-        End Function
-
-        Public Sub SetFP_LapsopayNull()
-            Me(Me.tableConfig_Lapsopay.FP_LapsopayColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFicheroCSVNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Lapsopay.FicheroCSVColumn)
-        End Function
-
-        Public Sub SetFicheroCSVNull()
-            Me(Me.tableConfig_Lapsopay.FicheroCSVColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_LapsopayRowChangeEvent

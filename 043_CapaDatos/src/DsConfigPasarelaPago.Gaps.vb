@@ -739,32 +739,6 @@ Partial Public Class DsConfigPasarelaPago
             End Set
         End Property
 
-        Public Property NumSerie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.NumSerieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumSerie' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.NumSerieColumn) = value
-            End Set
-        End Property
-
-        Public Property TCOD() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.TCODColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TCOD' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.TCODColumn) = value
-            End Set
-        End Property
-
         Public Property CabeceraTicketLin1() As String
             Get
                 Try 
@@ -960,58 +934,6 @@ Partial Public Class DsConfigPasarelaPago
             End Set
         End Property
 
-        Public Property ActivoPAYTEF() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoPAYTEFColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoPAYTEF' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoPAYTEFColumn) = value
-            End Set
-        End Property
-
-        Public Property ActivoePOMo() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoePOMoColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoePOMo' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoePOMoColumn) = value
-            End Set
-        End Property
-
-        Public Property ePOMo_Usuario() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ePOMo_UsuarioColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ePOMo_Usuario' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ePOMo_UsuarioColumn) = value
-            End Set
-        End Property
-
-        Public Property ePOMo_Token() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ePOMo_TokenColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ePOMo_Token' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ePOMo_TokenColumn) = value
-            End Set
-        End Property
-
         Public Property NoImprimirTicket() As Boolean
             Get
                 Try 
@@ -1022,123 +944,6 @@ Partial Public Class DsConfigPasarelaPago
             End Get
             Set
                 Me(Me.tableConfig_VisaPaylink.NoImprimirTicketColumn) = value
-            End Set
-        End Property
-
-        Public Property ActivoORX() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoORXColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoORX' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoORXColumn) = value
-            End Set
-        End Property
-
-        Public Property PuertoORX() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.PuertoORXColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PuertoORX' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.PuertoORXColumn) = value
-            End Set
-        End Property
-
-        Public Property ActivoCyteviaPay() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoCyteviaPayColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoCyteviaPay' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoCyteviaPayColumn) = value
-            End Set
-        End Property
-
-        Public Property PagoDirecto() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.PagoDirectoColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PagoDirecto' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.PagoDirectoColumn) = value
-            End Set
-        End Property
-
-        Public Property ActivoTpvpc() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoTpvpcColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoTpvpc' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoTpvpcColumn) = value
-            End Set
-        End Property
-
-        Public Property TipoTpvpc() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.TipoTpvpcColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoTpvpc' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.TipoTpvpcColumn) = value
-            End Set
-        End Property
-
-        Public Property Tpvpc_Comercio() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.Tpvpc_ComercioColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tpvpc_Comercio' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.Tpvpc_ComercioColumn) = value
-            End Set
-        End Property
-
-        Public Property Tpvpc_Terminal() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.Tpvpc_TerminalColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tpvpc_Terminal' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.Tpvpc_TerminalColumn) = value
-            End Set
-        End Property
-
-        Public Property Tpvpc_Clave() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.Tpvpc_ClaveColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tpvpc_Clave' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.Tpvpc_ClaveColumn) = value
             End Set
         End Property
 
@@ -1194,149 +999,6 @@ Partial Public Class DsConfigPasarelaPago
             End Set
         End Property
 
-        Public Property ActivoPAYTEF_Web() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoPAYTEF_WebColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoPAYTEF_Web' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoPAYTEF_WebColumn) = value
-            End Set
-        End Property
-
-        Public Property UsuarioPAYTEF_Web() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.UsuarioPAYTEF_WebColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'UsuarioPAYTEF_Web' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.UsuarioPAYTEF_WebColumn) = value
-            End Set
-        End Property
-
-        Public Property PasswordPAYTEF_Web() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.PasswordPAYTEF_WebColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PasswordPAYTEF_Web' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.PasswordPAYTEF_WebColumn) = value
-            End Set
-        End Property
-
-        Public Property TCOD_PAYTEF_Web() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.TCOD_PAYTEF_WebColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TCOD_PAYTEF_Web' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.TCOD_PAYTEF_WebColumn) = value
-            End Set
-        End Property
-
-        Public Property ActivoREDSYS_Web() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoREDSYS_WebColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoREDSYS_Web' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoREDSYS_WebColumn) = value
-            End Set
-        End Property
-
-        Public Property ComercioREDSYS_Web() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ComercioREDSYS_WebColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ComercioREDSYS_Web' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ComercioREDSYS_WebColumn) = value
-            End Set
-        End Property
-
-        Public Property TerminalREDSYS_Web() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.TerminalREDSYS_WebColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TerminalREDSYS_Web' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.TerminalREDSYS_WebColumn) = value
-            End Set
-        End Property
-
-        Public Property ClaveREDSYS_Web() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ClaveREDSYS_WebColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ClaveREDSYS_Web' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ClaveREDSYS_WebColumn) = value
-            End Set
-        End Property
-
-        Public Property Comercio_GooglePay() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.Comercio_GooglePayColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comercio_GooglePay' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.Comercio_GooglePayColumn) = value
-            End Set
-        End Property
-
-        Public Property Comercio_ApplePay() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.Comercio_ApplePayColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comercio_ApplePay' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.Comercio_ApplePayColumn) = value
-            End Set
-        End Property
-
-        Public Property ActivoEcopaynetWeb() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoEcopaynetWebColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoEcopaynetWeb' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoEcopaynetWebColumn) = value
-            End Set
-        End Property
-
         Public Property UsuarioEcopaynetWeb() As String
             Get
                 Try 
@@ -1386,58 +1048,6 @@ Partial Public Class DsConfigPasarelaPago
             End Get
             Set
                 Me(Me.tableConfig_VisaPaylink.PaytefReciboClienteColumn) = value
-            End Set
-        End Property
-
-        Public Property PasarelaTPVReciboEstablecimiento() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.PasarelaTPVReciboEstablecimientoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PasarelaTPVReciboEstablecimiento' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.PasarelaTPVReciboEstablecimientoColumn) = value
-            End Set
-        End Property
-
-        Public Property PasarelaTPVReciboCliente() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.PasarelaTPVReciboClienteColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PasarelaTPVReciboCliente' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.PasarelaTPVReciboClienteColumn) = value
-            End Set
-        End Property
-
-        Public Property ActivoMultiSafePayWeb() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ActivoMultiSafePayWebColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ActivoMultiSafePayWeb' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ActivoMultiSafePayWebColumn) = value
-            End Set
-        End Property
-
-        Public Property ApiKeyMultiSafePayWeb() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPaylink.ApiKeyMultiSafePayWebColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ApiKeyMultiSafePayWeb' in table 'Config_VisaPaylink' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPaylink.ApiKeyMultiSafePayWebColumn) = value
             End Set
         End Property
 
@@ -1934,130 +1544,13 @@ Partial Public Class DsConfigPasarelaPago
             End Set
         End Property
 
-        Public Property ExpandedConfigJSON() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.ExpandedConfigJSONColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ExpandedConfigJSON' in table 'Config_VisaPayLink_HTTP_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.ExpandedConfigJSONColumn) = value
-            End Set
-        End Property
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsServidorNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.ServidorColumn)
-        End Function
-
-        Public Sub SetServidorNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.ServidorColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoImpresionNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.TipoImpresionColumn)
-        End Function
-
-        Public Sub SetTipoImpresionNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.TipoImpresionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.ActivoColumn)
-        End Function
-
-        Public Sub SetActivoNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.ActivoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSecretKeyNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.SecretKeyColumn)
-        End Function
-
-        Public Sub SetSecretKeyNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.SecretKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLoginNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.LoginColumn)
-        End Function
-
-        Public Sub SetLoginNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.LoginColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPasswordNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.PasswordColumn)
-        End Function
-
-        Public Sub SetPasswordNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.PasswordColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsApikeyNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.ApikeyColumn)
-        End Function
-
-        Public Sub SetApikeyNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.ApikeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReciboEstablecimientoTipoImpNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.ReciboEstablecimientoTipoImpColumn)
-        End Function
-
-        Public Sub SetReciboEstablecimientoTipoImpNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.ReciboEstablecimientoTipoImpColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReciboClienteTipoImpNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.ReciboClienteTipoImpColumn)
-        End Function
-
-        Public Sub SetReciboClienteTipoImpNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.ReciboClienteTipoImpColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsExpandedConfigJSONNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_VisaPayLink_HTTP_Lineas.ExpandedConfigJSONColumn)
-        End Function
-
-        Public Sub SetExpandedConfigJSONNull()
-            Me(Me.tableConfig_VisaPayLink_HTTP_Lineas.ExpandedConfigJSONColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_VisaPayLink_HTTP_LineasRowChangeEvent
@@ -2296,19 +1789,6 @@ Partial Public Class DsConfigPasarelaPago
             End Set
         End Property
 
-        Public Property LineaConfig() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Visa_PinPad_Sublineas.LineaConfigColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaConfig' in table 'Config_Visa_PinPad_Sublineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Visa_PinPad_Sublineas.LineaConfigColumn) = value
-            End Set
-        End Property
-
         Public Property Linea() As Decimal
             Get
                 Try 
@@ -2319,19 +1799,6 @@ Partial Public Class DsConfigPasarelaPago
             End Get
             Set
                 Me(Me.tableConfig_Visa_PinPad_Sublineas.LineaColumn) = value
-            End Set
-        End Property
-
-        Public Property IdPinPad() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Visa_PinPad_Sublineas.IdPinPadColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IdPinPad' in table 'Config_Visa_PinPad_Sublineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Visa_PinPad_Sublineas.IdPinPadColumn) = value
             End Set
         End Property
 
@@ -2365,49 +1832,9 @@ Partial Public Class DsConfigPasarelaPago
             Return Me.IsNull(Me.tableConfig_Visa_PinPad_Sublineas.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_Visa_PinPad_Sublineas.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaConfigNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Visa_PinPad_Sublineas.LineaConfigColumn)
-        End Function
-
-        Public Sub SetLineaConfigNull()
-            Me(Me.tableConfig_Visa_PinPad_Sublineas.LineaConfigColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Visa_PinPad_Sublineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableConfig_Visa_PinPad_Sublineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIdPinPadNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Visa_PinPad_Sublineas.IdPinPadColumn)
-        End Function
-
-        Public Sub SetIdPinPadNull()
-            Me(Me.tableConfig_Visa_PinPad_Sublineas.IdPinPadColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableConfig_Visa_PinPad_Sublineas.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableConfig_Visa_PinPad_Sublineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUsableNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Visa_PinPad_Sublineas.UsableColumn)
-        End Function
-
-        Public Sub SetUsableNull()
-            Me(Me.tableConfig_Visa_PinPad_Sublineas.UsableColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_Visa_PinPad_SublineasRowChangeEvent

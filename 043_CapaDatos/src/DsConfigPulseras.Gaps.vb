@@ -394,58 +394,6 @@ Partial Public Class DsConfigPulseras
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConfig_PulserasProximidad.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_PulserasProximidad.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_PuertoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PulserasProximidad.Num_PuertoColumn)
-        End Function
-
-        Public Sub SetNum_PuertoNull()
-            Me(Me.tableConfig_PulserasProximidad.Num_PuertoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVelocidad_TransmisionNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PulserasProximidad.Velocidad_TransmisionColumn)
-        End Function
-
-        Public Sub SetVelocidad_TransmisionNull()
-            Me(Me.tableConfig_PulserasProximidad.Velocidad_TransmisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsParidadNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PulserasProximidad.ParidadColumn)
-        End Function
-
-        Public Sub SetParidadNull()
-            Me(Me.tableConfig_PulserasProximidad.ParidadColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_BitsNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PulserasProximidad.Num_BitsColumn)
-        End Function
-
-        Public Sub SetNum_BitsNull()
-            Me(Me.tableConfig_PulserasProximidad.Num_BitsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_Bits_ParoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PulserasProximidad.Num_Bits_ParoColumn)
-        End Function
-
-        Public Sub SetNum_Bits_ParoNull()
-            Me(Me.tableConfig_PulserasProximidad.Num_Bits_ParoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoDispositivoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PulserasProximidad.TipoDispositivoColumn)
-        End Function
-
-        Public Sub SetTipoDispositivoNull()
-            Me(Me.tableConfig_PulserasProximidad.TipoDispositivoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_PulserasProximidadRowChangeEvent

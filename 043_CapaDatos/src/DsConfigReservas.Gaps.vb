@@ -366,54 +366,6 @@ Partial Public Class DsConfigReservas
                 Me(Me.tableConfig_Reservas_Cabecera.FechaActual_PorDefectoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Reservas_Cabecera.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_Reservas_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_inicialNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Reservas_Cabecera.Hora_inicialColumn)
-        End Function
-
-        Public Sub SetHora_inicialNull()
-            Me(Me.tableConfig_Reservas_Cabecera.Hora_inicialColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_FinalNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Reservas_Cabecera.Hora_FinalColumn)
-        End Function
-
-        Public Sub SetHora_FinalNull()
-            Me(Me.tableConfig_Reservas_Cabecera.Hora_FinalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIntervaloNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Reservas_Cabecera.IntervaloColumn)
-        End Function
-
-        Public Sub SetIntervaloNull()
-            Me(Me.tableConfig_Reservas_Cabecera.IntervaloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsControl_CantidadNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Reservas_Cabecera.Control_CantidadColumn)
-        End Function
-
-        Public Sub SetControl_CantidadNull()
-            Me(Me.tableConfig_Reservas_Cabecera.Control_CantidadColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaActual_PorDefectoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Reservas_Cabecera.FechaActual_PorDefectoColumn)
-        End Function
-
-        Public Sub SetFechaActual_PorDefectoNull()
-            Me(Me.tableConfig_Reservas_Cabecera.FechaActual_PorDefectoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_Reservas_CabeceraRowChangeEvent

@@ -439,77 +439,9 @@ Partial Public Class DsConfigSuTurno
             End Set
         End Property
 
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SuTurno.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tableConfig_SuTurno.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableConfig_SuTurno.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableConfig_SuTurno.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIPNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SuTurno.IPColumn)
-        End Function
-
-        Public Sub SetIPNull()
-            Me(Me.tableConfig_SuTurno.IPColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPuertoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SuTurno.PuertoColumn)
-        End Function
-
-        Public Sub SetPuertoNull()
-            Me(Me.tableConfig_SuTurno.PuertoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDigitos_ContadorNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SuTurno.Digitos_ContadorColumn)
-        End Function
-
-        Public Sub SetDigitos_ContadorNull()
-            Me(Me.tableConfig_SuTurno.Digitos_ContadorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContadorNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SuTurno.ContadorColumn)
-        End Function
-
-        Public Sub SetContadorNull()
-            Me(Me.tableConfig_SuTurno.ContadorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNoTenerEnCuentaElCeroNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SuTurno.NoTenerEnCuentaElCeroColumn)
-        End Function
-
-        Public Sub SetNoTenerEnCuentaElCeroNull()
-            Me(Me.tableConfig_SuTurno.NoTenerEnCuentaElCeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsObligatorio_Asignar_SuTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SuTurno.Obligatorio_Asignar_SuTurnoColumn)
-        End Function
-
-        Public Sub SetObligatorio_Asignar_SuTurnoNull()
-            Me(Me.tableConfig_SuTurno.Obligatorio_Asignar_SuTurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMostrarSuTurno_EnPantallaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SuTurno.MostrarSuTurno_EnPantallaColumn)
-        End Function
-
-        Public Sub SetMostrarSuTurno_EnPantallaNull()
-            Me(Me.tableConfig_SuTurno.MostrarSuTurno_EnPantallaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_SuTurnoRowChangeEvent

@@ -390,62 +390,6 @@ Partial Public Class DsConfigSubscripcionesExtendidas
                 Me(Me.tableConfig_SubscripcionesExtendidas.CrearClienteSiMarketIdColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SubscripcionesExtendidas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_SubscripcionesExtendidas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCrearCliente_RecibirComandasNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SubscripcionesExtendidas.CrearCliente_RecibirComandasColumn)
-        End Function
-
-        Public Sub SetCrearCliente_RecibirComandasNull()
-            Me(Me.tableConfig_SubscripcionesExtendidas.CrearCliente_RecibirComandasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSinqro_SellingPointIdNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SubscripcionesExtendidas.Sinqro_SellingPointIdColumn)
-        End Function
-
-        Public Sub SetSinqro_SellingPointIdNull()
-            Me(Me.tableConfig_SubscripcionesExtendidas.Sinqro_SellingPointIdColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoFinalizacionComadasNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SubscripcionesExtendidas.TipoFinalizacionComadasColumn)
-        End Function
-
-        Public Sub SetTipoFinalizacionComadasNull()
-            Me(Me.tableConfig_SubscripcionesExtendidas.TipoFinalizacionComadasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTamanyoColaComandasRecibidasNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SubscripcionesExtendidas.TamanyoColaComandasRecibidasColumn)
-        End Function
-
-        Public Sub SetTamanyoColaComandasRecibidasNull()
-            Me(Me.tableConfig_SubscripcionesExtendidas.TamanyoColaComandasRecibidasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsArticuloParaInactivoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SubscripcionesExtendidas.ArticuloParaInactivoColumn)
-        End Function
-
-        Public Sub SetArticuloParaInactivoNull()
-            Me(Me.tableConfig_SubscripcionesExtendidas.ArticuloParaInactivoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCrearClienteSiMarketIdNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_SubscripcionesExtendidas.CrearClienteSiMarketIdColumn)
-        End Function
-
-        Public Sub SetCrearClienteSiMarketIdNull()
-            Me(Me.tableConfig_SubscripcionesExtendidas.CrearClienteSiMarketIdColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_SubscripcionesExtendidasRowChangeEvent

@@ -345,32 +345,6 @@ Partial Public Class DsConfigWebService
             End Set
         End Property
 
-        Public Property LineaUsuario() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_WebService_Comandos.LineaUsuarioColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaUsuario' in table 'Config_WebService_Comandos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_WebService_Comandos.LineaUsuarioColumn) = value
-            End Set
-        End Property
-
-        Public Property LineaComando() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_WebService_Comandos.LineaComandoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaComando' in table 'Config_WebService_Comandos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_WebService_Comandos.LineaComandoColumn) = value
-            End Set
-        End Property
-
         Public Property Comando() As String
             Get
                 Try 
@@ -387,42 +361,6 @@ Partial Public Class DsConfigWebService
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConfig_WebService_Comandos.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_WebService_Comandos.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaServidorNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Comandos.LineaServidorColumn)
-        End Function
-
-        Public Sub SetLineaServidorNull()
-            Me(Me.tableConfig_WebService_Comandos.LineaServidorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaUsuarioNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Comandos.LineaUsuarioColumn)
-        End Function
-
-        Public Sub SetLineaUsuarioNull()
-            Me(Me.tableConfig_WebService_Comandos.LineaUsuarioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaComandoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Comandos.LineaComandoColumn)
-        End Function
-
-        Public Sub SetLineaComandoNull()
-            Me(Me.tableConfig_WebService_Comandos.LineaComandoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComandoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Comandos.ComandoColumn)
-        End Function
-
-        Public Sub SetComandoNull()
-            Me(Me.tableConfig_WebService_Comandos.ComandoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_WebService_ComandosRowChangeEvent
@@ -887,32 +825,6 @@ Partial Public Class DsConfigWebService
             End Set
         End Property
 
-        Public Property CertificateDomain() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_WebService_Servidores.CertificateDomainColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CertificateDomain' in table 'Config_WebService_Servidores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_WebService_Servidores.CertificateDomainColumn) = value
-            End Set
-        End Property
-
-        Public Property AccesoEncriptado() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_WebService_Servidores.AccesoEncriptadoColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AccesoEncriptado' in table 'Config_WebService_Servidores' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_WebService_Servidores.AccesoEncriptadoColumn) = value
-            End Set
-        End Property
-
         Public Property UsarPassword() As Boolean
             Get
                 Try 
@@ -968,130 +880,6 @@ Partial Public Class DsConfigWebService
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConfig_WebService_Servidores.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_WebService_Servidores.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaServidorNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.LineaServidorColumn)
-        End Function
-
-        Public Sub SetLineaServidorNull()
-            Me(Me.tableConfig_WebService_Servidores.LineaServidorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.ActivoColumn)
-        End Function
-
-        Public Sub SetActivoNull()
-            Me(Me.tableConfig_WebService_Servidores.ActivoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoServicioNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.TipoServicioColumn)
-        End Function
-
-        Public Sub SetTipoServicioNull()
-            Me(Me.tableConfig_WebService_Servidores.TipoServicioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsListeningIPNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.ListeningIPColumn)
-        End Function
-
-        Public Sub SetListeningIPNull()
-            Me(Me.tableConfig_WebService_Servidores.ListeningIPColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsListeningPortNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.ListeningPortColumn)
-        End Function
-
-        Public Sub SetListeningPortNull()
-            Me(Me.tableConfig_WebService_Servidores.ListeningPortColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsConexionSeguraNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.ConexionSeguraColumn)
-        End Function
-
-        Public Sub SetConexionSeguraNull()
-            Me(Me.tableConfig_WebService_Servidores.ConexionSeguraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCertificateStoreNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.CertificateStoreColumn)
-        End Function
-
-        Public Sub SetCertificateStoreNull()
-            Me(Me.tableConfig_WebService_Servidores.CertificateStoreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCertificatePathNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.CertificatePathColumn)
-        End Function
-
-        Public Sub SetCertificatePathNull()
-            Me(Me.tableConfig_WebService_Servidores.CertificatePathColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCertificatePasswordNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.CertificatePasswordColumn)
-        End Function
-
-        Public Sub SetCertificatePasswordNull()
-            Me(Me.tableConfig_WebService_Servidores.CertificatePasswordColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCertificateDomainNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.CertificateDomainColumn)
-        End Function
-
-        Public Sub SetCertificateDomainNull()
-            Me(Me.tableConfig_WebService_Servidores.CertificateDomainColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAccesoEncriptadoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.AccesoEncriptadoColumn)
-        End Function
-
-        Public Sub SetAccesoEncriptadoNull()
-            Me(Me.tableConfig_WebService_Servidores.AccesoEncriptadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUsarPasswordNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.UsarPasswordColumn)
-        End Function
-
-        Public Sub SetUsarPasswordNull()
-            Me(Me.tableConfig_WebService_Servidores.UsarPasswordColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsClaveEncriptacionNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.ClaveEncriptacionColumn)
-        End Function
-
-        Public Sub SetClaveEncriptacionNull()
-            Me(Me.tableConfig_WebService_Servidores.ClaveEncriptacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMensajeComandaAceptadaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.MensajeComandaAceptadaColumn)
-        End Function
-
-        Public Sub SetMensajeComandaAceptadaNull()
-            Me(Me.tableConfig_WebService_Servidores.MensajeComandaAceptadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAudienciaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Servidores.AudienciaColumn)
-        End Function
-
-        Public Sub SetAudienciaNull()
-            Me(Me.tableConfig_WebService_Servidores.AudienciaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_WebService_ServidoresRowChangeEvent
@@ -1343,19 +1131,6 @@ Partial Public Class DsConfigWebService
             End Set
         End Property
 
-        Public Property LineaUsuario() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_WebService_Usuarios.LineaUsuarioColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LineaUsuario' in table 'Config_WebService_Usuarios' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_WebService_Usuarios.LineaUsuarioColumn) = value
-            End Set
-        End Property
-
         Public Property Login() As String
             Get
                 Try 
@@ -1382,66 +1157,9 @@ Partial Public Class DsConfigWebService
             End Set
         End Property
 
-        Public Property ConControlEmpleado() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_WebService_Usuarios.ConControlEmpleadoColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ConControlEmpleado' in table 'Config_WebService_Usuarios' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_WebService_Usuarios.ConControlEmpleadoColumn) = value
-            End Set
-        End Property
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConfig_WebService_Usuarios.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_WebService_Usuarios.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaServidorNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Usuarios.LineaServidorColumn)
-        End Function
-
-        Public Sub SetLineaServidorNull()
-            Me(Me.tableConfig_WebService_Usuarios.LineaServidorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaUsuarioNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Usuarios.LineaUsuarioColumn)
-        End Function
-
-        Public Sub SetLineaUsuarioNull()
-            Me(Me.tableConfig_WebService_Usuarios.LineaUsuarioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLoginNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Usuarios.LoginColumn)
-        End Function
-
-        Public Sub SetLoginNull()
-            Me(Me.tableConfig_WebService_Usuarios.LoginColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPasswordNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Usuarios.PasswordColumn)
-        End Function
-
-        Public Sub SetPasswordNull()
-            Me(Me.tableConfig_WebService_Usuarios.PasswordColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsConControlEmpleadoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_WebService_Usuarios.ConControlEmpleadoColumn)
-        End Function
-
-        Public Sub SetConControlEmpleadoNull()
-            Me(Me.tableConfig_WebService_Usuarios.ConControlEmpleadoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_WebService_UsuariosRowChangeEvent

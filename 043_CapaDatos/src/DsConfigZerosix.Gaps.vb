@@ -376,19 +376,6 @@ Partial Public Class DsConfigZerosix
             End Set
         End Property
 
-        Public Property ApiUri() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Zerosix.ApiUriColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ApiUri' in table 'Config_Zerosix' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Zerosix.ApiUriColumn) = value
-            End Set
-        End Property
-
         Public Property Tipo() As Decimal
             Get
                 Try 
@@ -401,83 +388,6 @@ Partial Public Class DsConfigZerosix
                 Me(Me.tableConfig_Zerosix.TipoColumn) = value
             End Set
         End Property
-
-        Public Property ApiUri2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Zerosix.ApiUri2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ApiUri2' in table 'Config_Zerosix' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Zerosix.ApiUri2Column) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Zerosix.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_Zerosix.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Zerosix.ActivoColumn)
-        End Function
-
-        Public Sub SetActivoNull()
-            Me(Me.tableConfig_Zerosix.ActivoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUserIdNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Zerosix.UserIdColumn)
-        End Function
-
-        Public Sub SetUserIdNull()
-            Me(Me.tableConfig_Zerosix.UserIdColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTokenNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Zerosix.TokenColumn)
-        End Function
-
-        Public Sub SetTokenNull()
-            Me(Me.tableConfig_Zerosix.TokenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivarLogNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Zerosix.ActivarLogColumn)
-        End Function
-
-        Public Sub SetActivarLogNull()
-            Me(Me.tableConfig_Zerosix.ActivarLogColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsApiUriNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Zerosix.ApiUriColumn)
-        End Function
-
-        Public Sub SetApiUriNull()
-            Me(Me.tableConfig_Zerosix.ApiUriColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Zerosix.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableConfig_Zerosix.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsApiUri2Null() As Boolean
-            Return Me.IsNull(Me.tableConfig_Zerosix.ApiUri2Column)
-        End Function
-
-        Public Sub SetApiUri2Null()
-            Me(Me.tableConfig_Zerosix.ApiUri2Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_ZerosixRowChangeEvent

@@ -390,62 +390,6 @@ Partial Public Class DsConfig_Adhoc
                 Me(Me.tableConfig_Adhoc.CodigoDeControlColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Adhoc.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_Adhoc.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNexus_ActivoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Adhoc.Nexus_ActivoColumn)
-        End Function
-
-        Public Sub SetNexus_ActivoNull()
-            Me(Me.tableConfig_Adhoc.Nexus_ActivoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNexus_ApiKeyNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Adhoc.Nexus_ApiKeyColumn)
-        End Function
-
-        Public Sub SetNexus_ApiKeyNull()
-            Me(Me.tableConfig_Adhoc.Nexus_ApiKeyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNexus_UrlApiNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Adhoc.Nexus_UrlApiColumn)
-        End Function
-
-        Public Sub SetNexus_UrlApiNull()
-            Me(Me.tableConfig_Adhoc.Nexus_UrlApiColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNexus_UrlDashboardNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Adhoc.Nexus_UrlDashboardColumn)
-        End Function
-
-        Public Sub SetNexus_UrlDashboardNull()
-            Me(Me.tableConfig_Adhoc.Nexus_UrlDashboardColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNexus_ActivarLogNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Adhoc.Nexus_ActivarLogColumn)
-        End Function
-
-        Public Sub SetNexus_ActivarLogNull()
-            Me(Me.tableConfig_Adhoc.Nexus_ActivarLogColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoDeControlNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Adhoc.CodigoDeControlColumn)
-        End Function
-
-        Public Sub SetCodigoDeControlNull()
-            Me(Me.tableConfig_Adhoc.CodigoDeControlColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_AdhocRowChangeEvent

@@ -486,32 +486,6 @@ Partial Public Class DsConfig_Autofactura
             End Set
         End Property
 
-        Public Property Literal1() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_AutoFactura.Literal1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Literal1' in table 'Config_AutoFactura' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_AutoFactura.Literal1Column) = value
-            End Set
-        End Property
-
-        Public Property Literal2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_AutoFactura.Literal2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Literal2' in table 'Config_AutoFactura' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_AutoFactura.Literal2Column) = value
-            End Set
-        End Property
-
         Public Property Terminal_Escucha() As Decimal
             Get
                 Try 
@@ -524,94 +498,6 @@ Partial Public Class DsConfig_Autofactura
                 Me(Me.tableConfig_AutoFactura.Terminal_EscuchaColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_AutoFactura.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLogo_EstablecimientoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.Logo_EstablecimientoColumn)
-        End Function
-
-        Public Sub SetLogo_EstablecimientoNull()
-            Me(Me.tableConfig_AutoFactura.Logo_EstablecimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_EstablecimientoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.Nombre_EstablecimientoColumn)
-        End Function
-
-        Public Sub SetNombre_EstablecimientoNull()
-            Me(Me.tableConfig_AutoFactura.Nombre_EstablecimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_Config_EmailNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.Codigo_Config_EmailColumn)
-        End Function
-
-        Public Sub SetCodigo_Config_EmailNull()
-            Me(Me.tableConfig_AutoFactura.Codigo_Config_EmailColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNif_EmpresaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.Nif_EmpresaColumn)
-        End Function
-
-        Public Sub SetNif_EmpresaNull()
-            Me(Me.tableConfig_AutoFactura.Nif_EmpresaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroOrdenNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.NumeroOrdenColumn)
-        End Function
-
-        Public Sub SetNumeroOrdenNull()
-            Me(Me.tableConfig_AutoFactura.NumeroOrdenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIdentificadorNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.IdentificadorColumn)
-        End Function
-
-        Public Sub SetIdentificadorNull()
-            Me(Me.tableConfig_AutoFactura.IdentificadorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIntervalo_ConsultaWebNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.Intervalo_ConsultaWebColumn)
-        End Function
-
-        Public Sub SetIntervalo_ConsultaWebNull()
-            Me(Me.tableConfig_AutoFactura.Intervalo_ConsultaWebColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLiteral1Null() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.Literal1Column)
-        End Function
-
-        Public Sub SetLiteral1Null()
-            Me(Me.tableConfig_AutoFactura.Literal1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLiteral2Null() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.Literal2Column)
-        End Function
-
-        Public Sub SetLiteral2Null()
-            Me(Me.tableConfig_AutoFactura.Literal2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTerminal_EscuchaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura.Terminal_EscuchaColumn)
-        End Function
-
-        Public Sub SetTerminal_EscuchaNull()
-            Me(Me.tableConfig_AutoFactura.Terminal_EscuchaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_AutoFacturaRowChangeEvent
@@ -861,106 +747,6 @@ Partial Public Class DsConfig_Autofactura
                 Me(Me.tableConfig_AutoFactura_Terminales.LineaColumn) = value
             End Set
         End Property
-
-        Public Property Serie_FraSustitutivas() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_AutoFactura_Terminales.Serie_FraSustitutivasColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Serie_FraSustitutivas' in table 'Config_AutoFactura_Terminales' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_AutoFactura_Terminales.Serie_FraSustitutivasColumn) = value
-            End Set
-        End Property
-
-        Public Property DescSerie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_AutoFactura_Terminales.DescSerieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DescSerie' in table 'Config_AutoFactura_Terminales' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_AutoFactura_Terminales.DescSerieColumn) = value
-            End Set
-        End Property
-
-        Public Property SerieOrigen() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_AutoFactura_Terminales.SerieOrigenColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SerieOrigen' in table 'Config_AutoFactura_Terminales' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_AutoFactura_Terminales.SerieOrigenColumn) = value
-            End Set
-        End Property
-
-        Public Property DescSerieOrigen() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_AutoFactura_Terminales.DescSerieOrigenColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DescSerieOrigen' in table 'Config_AutoFactura_Terminales' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_AutoFactura_Terminales.DescSerieOrigenColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura_Terminales.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_AutoFactura_Terminales.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura_Terminales.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableConfig_AutoFactura_Terminales.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerie_FraSustitutivasNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura_Terminales.Serie_FraSustitutivasColumn)
-        End Function
-
-        Public Sub SetSerie_FraSustitutivasNull()
-            Me(Me.tableConfig_AutoFactura_Terminales.Serie_FraSustitutivasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescSerieNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura_Terminales.DescSerieColumn)
-        End Function
-
-        Public Sub SetDescSerieNull()
-            Me(Me.tableConfig_AutoFactura_Terminales.DescSerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerieOrigenNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura_Terminales.SerieOrigenColumn)
-        End Function
-
-        Public Sub SetSerieOrigenNull()
-            Me(Me.tableConfig_AutoFactura_Terminales.SerieOrigenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescSerieOrigenNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_AutoFactura_Terminales.DescSerieOrigenColumn)
-        End Function
-
-        Public Sub SetDescSerieOrigenNull()
-            Me(Me.tableConfig_AutoFactura_Terminales.DescSerieOrigenColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_AutoFactura_TerminalesRowChangeEvent
@@ -1392,19 +1178,6 @@ Partial Public Class DsConfig_Autofactura
             End Set
         End Property
 
-        Public Property NombreApellido_RazonFiscal() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConsola_ErroresAutoFactura.NombreApellido_RazonFiscalColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NombreApellido_RazonFiscal' in table 'Consola_ErroresAutoFactura' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConsola_ErroresAutoFactura.NombreApellido_RazonFiscalColumn) = value
-            End Set
-        End Property
-
         Public Property Direccion() As String
             Get
                 Try 
@@ -1441,32 +1214,6 @@ Partial Public Class DsConfig_Autofactura
             End Get
             Set
                 Me(Me.tableConsola_ErroresAutoFactura.PoblacionColumn) = value
-            End Set
-        End Property
-
-        Public Property ID_Pais() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConsola_ErroresAutoFactura.ID_PaisColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID_Pais' in table 'Consola_ErroresAutoFactura' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConsola_ErroresAutoFactura.ID_PaisColumn) = value
-            End Set
-        End Property
-
-        Public Property ID_TipoDocumento() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConsola_ErroresAutoFactura.ID_TipoDocumentoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID_TipoDocumento' in table 'Consola_ErroresAutoFactura' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConsola_ErroresAutoFactura.ID_TipoDocumentoColumn) = value
             End Set
         End Property
 
@@ -1522,19 +1269,6 @@ Partial Public Class DsConfig_Autofactura
             End Set
         End Property
 
-        Public Property HoraOperacion() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableConsola_ErroresAutoFactura.HoraOperacionColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'HoraOperacion' in table 'Consola_ErroresAutoFactura' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConsola_ErroresAutoFactura.HoraOperacionColumn) = value
-            End Set
-        End Property
-
         Public Property DescripcionError() As String
             Get
                 Try 
@@ -1548,183 +1282,13 @@ Partial Public Class DsConfig_Autofactura
             End Set
         End Property
 
-        Public Property SerieSustitutiva() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConsola_ErroresAutoFactura.SerieSustitutivaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SerieSustitutiva' in table 'Consola_ErroresAutoFactura' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConsola_ErroresAutoFactura.SerieSustitutivaColumn) = value
-            End Set
-        End Property
-
-        Public Property NumeroSustitutiva() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConsola_ErroresAutoFactura.NumeroSustitutivaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumeroSustitutiva' in table 'Consola_ErroresAutoFactura' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConsola_ErroresAutoFactura.NumeroSustitutivaColumn) = value
-            End Set
-        End Property
-
-        Public Function IsIDNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.IDColumn)
-        End Function
-
-        Public Sub SetIDNull()
-            Me(Me.tableConsola_ErroresAutoFactura.IDColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableConsola_ErroresAutoFactura.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableConsola_ErroresAutoFactura.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableConsola_ErroresAutoFactura.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableConsola_ErroresAutoFactura.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombreApellido_RazonFiscalNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.NombreApellido_RazonFiscalColumn)
-        End Function
-
-        Public Sub SetNombreApellido_RazonFiscalNull()
-            Me(Me.tableConsola_ErroresAutoFactura.NombreApellido_RazonFiscalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDireccionNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.DireccionColumn)
-        End Function
-
-        Public Sub SetDireccionNull()
-            Me(Me.tableConsola_ErroresAutoFactura.DireccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoPostalNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.CodigoPostalColumn)
-        End Function
-
-        Public Sub SetCodigoPostalNull()
-            Me(Me.tableConsola_ErroresAutoFactura.CodigoPostalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPoblacionNull() As Boolean
             Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.PoblacionColumn)
         End Function
-
-        Public Sub SetPoblacionNull()
-            Me(Me.tableConsola_ErroresAutoFactura.PoblacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsID_PaisNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.ID_PaisColumn)
-        End Function
-
-        Public Sub SetID_PaisNull()
-            Me(Me.tableConsola_ErroresAutoFactura.ID_PaisColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsID_TipoDocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.ID_TipoDocumentoColumn)
-        End Function
-
-        Public Sub SetID_TipoDocumentoNull()
-            Me(Me.tableConsola_ErroresAutoFactura.ID_TipoDocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNIFNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.NIFColumn)
-        End Function
-
-        Public Sub SetNIFNull()
-            Me(Me.tableConsola_ErroresAutoFactura.NIFColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmailNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.EmailColumn)
-        End Function
-
-        Public Sub SetEmailNull()
-            Me(Me.tableConsola_ErroresAutoFactura.EmailColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_Fiscal_LargoNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.Nombre_Fiscal_LargoColumn)
-        End Function
-
-        Public Sub SetNombre_Fiscal_LargoNull()
-            Me(Me.tableConsola_ErroresAutoFactura.Nombre_Fiscal_LargoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaOperacionNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.FechaOperacionColumn)
-        End Function
-
-        Public Sub SetFechaOperacionNull()
-            Me(Me.tableConsola_ErroresAutoFactura.FechaOperacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraOperacionNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.HoraOperacionColumn)
-        End Function
-
-        Public Sub SetHoraOperacionNull()
-            Me(Me.tableConsola_ErroresAutoFactura.HoraOperacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcionErrorNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.DescripcionErrorColumn)
-        End Function
-
-        Public Sub SetDescripcionErrorNull()
-            Me(Me.tableConsola_ErroresAutoFactura.DescripcionErrorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerieSustitutivaNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.SerieSustitutivaColumn)
-        End Function
-
-        Public Sub SetSerieSustitutivaNull()
-            Me(Me.tableConsola_ErroresAutoFactura.SerieSustitutivaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroSustitutivaNull() As Boolean
-            Return Me.IsNull(Me.tableConsola_ErroresAutoFactura.NumeroSustitutivaColumn)
-        End Function
-
-        Public Sub SetNumeroSustitutivaNull()
-            Me(Me.tableConsola_ErroresAutoFactura.NumeroSustitutivaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Consola_ErroresAutoFacturaRowChangeEvent

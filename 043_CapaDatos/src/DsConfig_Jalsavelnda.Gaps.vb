@@ -575,19 +575,6 @@ Partial Public Class DsConfig_Jalsavelnda
             End Set
         End Property
 
-        Public Property IP_Entrada() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Jalsavelnda.IP_EntradaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IP_Entrada' in table 'Config_Jalsavelnda' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Jalsavelnda.IP_EntradaColumn) = value
-            End Set
-        End Property
-
         Public Property Limite_Conexiones() As Decimal
             Get
                 Try 
@@ -679,157 +666,13 @@ Partial Public Class DsConfig_Jalsavelnda
             End Set
         End Property
 
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tableConfig_Jalsavelnda.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableConfig_Jalsavelnda.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableConfig_Jalsavelnda.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_PerfilNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.Num_PerfilColumn)
-        End Function
-
-        Public Sub SetNum_PerfilNull()
-            Me(Me.tableConfig_Jalsavelnda.Num_PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTipo_PrecioNull() As Boolean
             Return Me.IsNull(Me.tableConfig_Jalsavelnda.Tipo_PrecioColumn)
         End Function
-
-        Public Sub SetTipo_PrecioNull()
-            Me(Me.tableConfig_Jalsavelnda.Tipo_PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_EstablecimientoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.Nombre_EstablecimientoColumn)
-        End Function
-
-        Public Sub SetNombre_EstablecimientoNull()
-            Me(Me.tableConfig_Jalsavelnda.Nombre_EstablecimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleadoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.EmpleadoColumn)
-        End Function
-
-        Public Sub SetEmpleadoNull()
-            Me(Me.tableConfig_Jalsavelnda.EmpleadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMostrarDesc_SelecIdiomaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.MostrarDesc_SelecIdiomaColumn)
-        End Function
-
-        Public Sub SetMostrarDesc_SelecIdiomaNull()
-            Me(Me.tableConfig_Jalsavelnda.MostrarDesc_SelecIdiomaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTiempoParaCancelarComandaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.TiempoParaCancelarComandaColumn)
-        End Function
-
-        Public Sub SetTiempoParaCancelarComandaNull()
-            Me(Me.tableConfig_Jalsavelnda.TiempoParaCancelarComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVersion_DemoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.Version_DemoColumn)
-        End Function
-
-        Public Sub SetVersion_DemoNull()
-            Me(Me.tableConfig_Jalsavelnda.Version_DemoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPuerto_ComunicacionesNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.Puerto_ComunicacionesColumn)
-        End Function
-
-        Public Sub SetPuerto_ComunicacionesNull()
-            Me(Me.tableConfig_Jalsavelnda.Puerto_ComunicacionesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPuerto_Servidor_WebNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.Puerto_Servidor_WebColumn)
-        End Function
-
-        Public Sub SetPuerto_Servidor_WebNull()
-            Me(Me.tableConfig_Jalsavelnda.Puerto_Servidor_WebColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIP_EntradaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.IP_EntradaColumn)
-        End Function
-
-        Public Sub SetIP_EntradaNull()
-            Me(Me.tableConfig_Jalsavelnda.IP_EntradaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLimite_ConexionesNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.Limite_ConexionesColumn)
-        End Function
-
-        Public Sub SetLimite_ConexionesNull()
-            Me(Me.tableConfig_Jalsavelnda.Limite_ConexionesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTerminal_AsociadoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.Terminal_AsociadoColumn)
-        End Function
-
-        Public Sub SetTerminal_AsociadoNull()
-            Me(Me.tableConfig_Jalsavelnda.Terminal_AsociadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_CierreNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.Tipo_CierreColumn)
-        End Function
-
-        Public Sub SetTipo_CierreNull()
-            Me(Me.tableConfig_Jalsavelnda.Tipo_CierreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIP_ServidorNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.IP_ServidorColumn)
-        End Function
-
-        Public Sub SetIP_ServidorNull()
-            Me(Me.tableConfig_Jalsavelnda.IP_ServidorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPreciosPorSalonNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.PreciosPorSalonColumn)
-        End Function
-
-        Public Sub SetPreciosPorSalonNull()
-            Me(Me.tableConfig_Jalsavelnda.PreciosPorSalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMensajeComandaAceptadaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.MensajeComandaAceptadaColumn)
-        End Function
-
-        Public Sub SetMensajeComandaAceptadaNull()
-            Me(Me.tableConfig_Jalsavelnda.MensajeComandaAceptadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTiempoMaximoSesionNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_Jalsavelnda.TiempoMaximoSesionColumn)
-        End Function
-
-        Public Sub SetTiempoMaximoSesionNull()
-            Me(Me.tableConfig_Jalsavelnda.TiempoMaximoSesionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_JalsavelndaRowChangeEvent

@@ -390,62 +390,6 @@ Partial Public Class DsConfig_PuestaACeroDis
                 Me(Me.tableConfig_PuestaAceroDis.PassWord_ConsumicionesColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PuestaAceroDis.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_PuestaAceroDis.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOpcion_Puesta_A_Cero_PerchasNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PuestaAceroDis.Opcion_Puesta_A_Cero_PerchasColumn)
-        End Function
-
-        Public Sub SetOpcion_Puesta_A_Cero_PerchasNull()
-            Me(Me.tableConfig_PuestaAceroDis.Opcion_Puesta_A_Cero_PerchasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDias_Antes_PerchasNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PuestaAceroDis.Dias_Antes_PerchasColumn)
-        End Function
-
-        Public Sub SetDias_Antes_PerchasNull()
-            Me(Me.tableConfig_PuestaAceroDis.Dias_Antes_PerchasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPassWord_PerchasNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PuestaAceroDis.PassWord_PerchasColumn)
-        End Function
-
-        Public Sub SetPassWord_PerchasNull()
-            Me(Me.tableConfig_PuestaAceroDis.PassWord_PerchasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOpcion_Puesta_A_Cero_ConsumicionesNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PuestaAceroDis.Opcion_Puesta_A_Cero_ConsumicionesColumn)
-        End Function
-
-        Public Sub SetOpcion_Puesta_A_Cero_ConsumicionesNull()
-            Me(Me.tableConfig_PuestaAceroDis.Opcion_Puesta_A_Cero_ConsumicionesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDias_Antes_ConsumicionesNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PuestaAceroDis.Dias_Antes_ConsumicionesColumn)
-        End Function
-
-        Public Sub SetDias_Antes_ConsumicionesNull()
-            Me(Me.tableConfig_PuestaAceroDis.Dias_Antes_ConsumicionesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPassWord_ConsumicionesNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_PuestaAceroDis.PassWord_ConsumicionesColumn)
-        End Function
-
-        Public Sub SetPassWord_ConsumicionesNull()
-            Me(Me.tableConfig_PuestaAceroDis.PassWord_ConsumicionesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_PuestaAceroDisRowChangeEvent

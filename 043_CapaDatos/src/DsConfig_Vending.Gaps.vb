@@ -954,162 +954,6 @@ Partial Public Class DsConfig_Vending
             End Set
         End Property
 
-        Public Property Color_Fondo_Boton_1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Fondo_Boton_1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Fondo_Boton_1' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Fondo_Boton_1Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Letra_Boton_1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Letra_Boton_1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Letra_Boton_1' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Letra_Boton_1Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Fondo_Precio_1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Fondo_Precio_1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Fondo_Precio_1' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Fondo_Precio_1Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Letra_Precio_1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Letra_Precio_1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Letra_Precio_1' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Letra_Precio_1Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Circulo_1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Circulo_1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Circulo_1' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Circulo_1Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Circulo_Seleccionada_1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Circulo_Seleccionada_1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Circulo_Seleccionada_1' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Circulo_Seleccionada_1Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Fondo_Boton_2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Fondo_Boton_2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Fondo_Boton_2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Fondo_Boton_2Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Letra_Boton_2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Letra_Boton_2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Letra_Boton_2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Letra_Boton_2Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Fondo_Precio_2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Fondo_Precio_2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Fondo_Precio_2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Fondo_Precio_2Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Letra_Precio_2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Letra_Precio_2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Letra_Precio_2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Letra_Precio_2Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Circulo_2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Circulo_2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Circulo_2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Circulo_2Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Circulo_Seleccionada_2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Circulo_Seleccionada_2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Circulo_Seleccionada_2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Circulo_Seleccionada_2Column) = value
-            End Set
-        End Property
-
         Public Property Empleado() As Decimal
             Get
                 Try 
@@ -1162,19 +1006,6 @@ Partial Public Class DsConfig_Vending
             End Set
         End Property
 
-        Public Property Descripcion_Idioma() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Descripcion_IdiomaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_Idioma' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Descripcion_IdiomaColumn) = value
-            End Set
-        End Property
-
         Public Property CerrarDoc_ConTarjeta() As Boolean
             Get
                 Try 
@@ -1211,84 +1042,6 @@ Partial Public Class DsConfig_Vending
             End Get
             Set
                 Me(Me.tableConfig_Vending.CerrarDoc_PagoEnBarraColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_Fondo_Boton_3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Fondo_Boton_3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Fondo_Boton_3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Fondo_Boton_3Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Letra_Boton_3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Letra_Boton_3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Letra_Boton_3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Letra_Boton_3Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Fondo_Precio_3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Fondo_Precio_3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Fondo_Precio_3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Fondo_Precio_3Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Letra_Precio_3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Letra_Precio_3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Letra_Precio_3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Letra_Precio_3Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Circulo_3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Circulo_3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Circulo_3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Circulo_3Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Circulo_Seleccionada_3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Circulo_Seleccionada_3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Circulo_Seleccionada_3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Circulo_Seleccionada_3Column) = value
             End Set
         End Property
 
@@ -1341,19 +1094,6 @@ Partial Public Class DsConfig_Vending
             End Get
             Set
                 Me(Me.tableConfig_Vending.Color_Letra_ComandaColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_Letra_Articulos_SubTitulos() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Letra_Articulos_SubTitulosColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Letra_Articulos_SubTitulos' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Letra_Articulos_SubTitulosColumn) = value
             End Set
         End Property
 
@@ -1500,32 +1240,6 @@ Partial Public Class DsConfig_Vending
             End Set
         End Property
 
-        Public Property Descripcion_Modo2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Descripcion_Modo2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_Modo2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Descripcion_Modo2Column) = value
-            End Set
-        End Property
-
-        Public Property Comentario_Comanda_Modo2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Comentario_Comanda_Modo2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario_Comanda_Modo2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Comentario_Comanda_Modo2Column) = value
-            End Set
-        End Property
-
         Public Property Ruta_Grafico_Modo2() As String
             Get
                 Try 
@@ -1565,58 +1279,6 @@ Partial Public Class DsConfig_Vending
             End Set
         End Property
 
-        Public Property Empleado_Modo2() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Empleado_Modo2Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado_Modo2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Empleado_Modo2Column) = value
-            End Set
-        End Property
-
-        Public Property Activar_Modo3() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Activar_Modo3Column),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_Modo3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Activar_Modo3Column) = value
-            End Set
-        End Property
-
-        Public Property Descripcion_Modo3() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Descripcion_Modo3Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_Modo3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Descripcion_Modo3Column) = value
-            End Set
-        End Property
-
-        Public Property Comentario_Comanda_Modo3() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Comentario_Comanda_Modo3Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario_Comanda_Modo3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Comentario_Comanda_Modo3Column) = value
-            End Set
-        End Property
-
         Public Property Ruta_Grafico_Modo3() As String
             Get
                 Try 
@@ -1630,19 +1292,6 @@ Partial Public Class DsConfig_Vending
             End Set
         End Property
 
-        Public Property Num_Perfil_Modo3() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Num_Perfil_Modo3Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Perfil_Modo3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Num_Perfil_Modo3Column) = value
-            End Set
-        End Property
-
         Public Property Tipo_Precio_Modo3() As Decimal
             Get
                 Try 
@@ -1653,32 +1302,6 @@ Partial Public Class DsConfig_Vending
             End Get
             Set
                 Me(Me.tableConfig_Vending.Tipo_Precio_Modo3Column) = value
-            End Set
-        End Property
-
-        Public Property Empleado_Modo3() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Empleado_Modo3Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado_Modo3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Empleado_Modo3Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Nombre_Establecimiento() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Nombre_EstablecimientoColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Nombre_Establecimiento' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Nombre_EstablecimientoColumn) = value
             End Set
         End Property
 
@@ -1744,32 +1367,6 @@ Partial Public Class DsConfig_Vending
             End Get
             Set
                 Me(Me.tableConfig_Vending.Departamentos_Con_BordeColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_Fondo_Boton_Siguiente_Dep() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Fondo_Boton_Siguiente_DepColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Fondo_Boton_Siguiente_Dep' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Fondo_Boton_Siguiente_DepColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_Borde_Boton_Siguiente_Dep() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Borde_Boton_Siguiente_DepColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Borde_Boton_Siguiente_Dep' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Borde_Boton_Siguiente_DepColumn) = value
             End Set
         End Property
 
@@ -2228,84 +1825,6 @@ Partial Public Class DsConfig_Vending
             End Set
         End Property
 
-        Public Property Color_Fondo_GridPacks() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Fondo_GridPacksColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Fondo_GridPacks' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Fondo_GridPacksColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_Letra_GridPacks() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Letra_GridPacksColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Letra_GridPacks' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Letra_GridPacksColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_FondoRow_GridPacks() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_FondoRow_GridPacksColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_FondoRow_GridPacks' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_FondoRow_GridPacksColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_FondoRowAlternate_GridPacks() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_FondoRowAlternate_GridPacksColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_FondoRowAlternate_GridPacks' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_FondoRowAlternate_GridPacksColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_FondoRowSelected_GridPacks() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_FondoRowSelected_GridPacksColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_FondoRowSelected_GridPacks' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_FondoRowSelected_GridPacksColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_LetraRowSelected_GridPacks() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_LetraRowSelected_GridPacksColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_LetraRowSelected_GridPacks' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_LetraRowSelected_GridPacksColumn) = value
-            End Set
-        End Property
-
         Public Property GridPacks_Con_Borde() As Boolean
             Get
                 Try 
@@ -2316,19 +1835,6 @@ Partial Public Class DsConfig_Vending
             End Get
             Set
                 Me(Me.tableConfig_Vending.GridPacks_Con_BordeColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_Borde_GridPacks() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Borde_GridPacksColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Borde_GridPacks' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Borde_GridPacksColumn) = value
             End Set
         End Property
 
@@ -2358,45 +1864,6 @@ Partial Public Class DsConfig_Vending
             End Set
         End Property
 
-        Public Property Color_Texto_Modo1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Texto_Modo1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Texto_Modo1' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Texto_Modo1Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Texto_Modo2() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Texto_Modo2Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Texto_Modo2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Texto_Modo2Column) = value
-            End Set
-        End Property
-
-        Public Property Color_Texto_Modo3() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Texto_Modo3Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Texto_Modo3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Texto_Modo3Column) = value
-            End Set
-        End Property
-
         Public Property EntradaDeCodigoNumerica_Modo1() As Boolean
             Get
                 Try 
@@ -2407,32 +1874,6 @@ Partial Public Class DsConfig_Vending
             End Get
             Set
                 Me(Me.tableConfig_Vending.EntradaDeCodigoNumerica_Modo1Column) = value
-            End Set
-        End Property
-
-        Public Property EntradaDeCodigoNumerica_Modo2() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.EntradaDeCodigoNumerica_Modo2Column),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EntradaDeCodigoNumerica_Modo2' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.EntradaDeCodigoNumerica_Modo2Column) = value
-            End Set
-        End Property
-
-        Public Property EntradaDeCodigoNumerica_Modo3() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.EntradaDeCodigoNumerica_Modo3Column),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EntradaDeCodigoNumerica_Modo3' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.EntradaDeCodigoNumerica_Modo3Column) = value
             End Set
         End Property
 
@@ -2449,19 +1890,6 @@ Partial Public Class DsConfig_Vending
             End Set
         End Property
 
-        Public Property Descripcion_RecargaTarjetas() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Descripcion_RecargaTarjetasColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_RecargaTarjetas' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Descripcion_RecargaTarjetasColumn) = value
-            End Set
-        End Property
-
         Public Property Ruta_Grafico_RecargaTarjetas() As String
             Get
                 Try 
@@ -2472,19 +1900,6 @@ Partial Public Class DsConfig_Vending
             End Get
             Set
                 Me(Me.tableConfig_Vending.Ruta_Grafico_RecargaTarjetasColumn) = value
-            End Set
-        End Property
-
-        Public Property Color_Texto_RecargaTarjetas() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_Vending.Color_Texto_RecargaTarjetasColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Color_Texto_RecargaTarjetas' in table 'Config_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_Vending.Color_Texto_RecargaTarjetasColumn) = value
             End Set
         End Property
 
@@ -2735,10 +2150,6 @@ Partial Public Class DsConfig_Vending
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConfig_Vending_Lineas.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_Vending_Lineas.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_Vending_LineasRowChangeEvent
@@ -2909,10 +2320,6 @@ Partial Public Class DsConfig_Vending
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableConfig_Vending_FondoPantalla.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableConfig_Vending_FondoPantalla.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_Vending_FondoPantallaRowChangeEvent

@@ -339,19 +339,6 @@ Partial Public Class DsConfiguracionSQL
             End Set
         End Property
 
-        Public Property Activar_Timeout() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfiguracionSQL.Activar_TimeoutColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_Timeout' in table 'ConfiguracionSQL' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfiguracionSQL.Activar_TimeoutColumn) = value
-            End Set
-        End Property
-
         Public Property Timeout() As Integer
             Get
                 Try 
@@ -364,88 +351,6 @@ Partial Public Class DsConfiguracionSQL
                 Me(Me.tableConfiguracionSQL.TimeoutColumn) = value
             End Set
         End Property
-
-        Public Property CargarArticulos() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfiguracionSQL.CargarArticulosColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CargarArticulos' in table 'ConfiguracionSQL' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfiguracionSQL.CargarArticulosColumn) = value
-            End Set
-        End Property
-
-        Public Property Timeout_Conexion() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfiguracionSQL.Timeout_ConexionColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Timeout_Conexion' in table 'ConfiguracionSQL' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfiguracionSQL.Timeout_ConexionColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfiguracionSQL.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfiguracionSQL.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivar_Transaccion_ComandasNull() As Boolean
-            Return Me.IsNull(Me.tableConfiguracionSQL.Activar_Transaccion_ComandasColumn)
-        End Function
-
-        Public Sub SetActivar_Transaccion_ComandasNull()
-            Me(Me.tableConfiguracionSQL.Activar_Transaccion_ComandasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivar_Transaccion_DocumentosNull() As Boolean
-            Return Me.IsNull(Me.tableConfiguracionSQL.Activar_Transaccion_DocumentosColumn)
-        End Function
-
-        Public Sub SetActivar_Transaccion_DocumentosNull()
-            Me(Me.tableConfiguracionSQL.Activar_Transaccion_DocumentosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivar_TimeoutNull() As Boolean
-            Return Me.IsNull(Me.tableConfiguracionSQL.Activar_TimeoutColumn)
-        End Function
-
-        Public Sub SetActivar_TimeoutNull()
-            Me(Me.tableConfiguracionSQL.Activar_TimeoutColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTimeoutNull() As Boolean
-            Return Me.IsNull(Me.tableConfiguracionSQL.TimeoutColumn)
-        End Function
-
-        Public Sub SetTimeoutNull()
-            Me(Me.tableConfiguracionSQL.TimeoutColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCargarArticulosNull() As Boolean
-            Return Me.IsNull(Me.tableConfiguracionSQL.CargarArticulosColumn)
-        End Function
-
-        Public Sub SetCargarArticulosNull()
-            Me(Me.tableConfiguracionSQL.CargarArticulosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTimeout_ConexionNull() As Boolean
-            Return Me.IsNull(Me.tableConfiguracionSQL.Timeout_ConexionColumn)
-        End Function
-
-        Public Sub SetTimeout_ConexionNull()
-            Me(Me.tableConfiguracionSQL.Timeout_ConexionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ConfiguracionSQLRowChangeEvent

@@ -353,67 +353,6 @@ Partial Public Class DsCoverManager
                 Me(Me.tableConfig_CoverManager.SalonPorDefectoColumn) = value
             End Set
         End Property
-
-        Public Property IntentarAsociarAClienteBDP() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_CoverManager.IntentarAsociarAClienteBDPColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IntentarAsociarAClienteBDP' in table 'Config_CoverManager' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_CoverManager.IntentarAsociarAClienteBDPColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_CoverManager.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_CoverManager.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRestaurantIDNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_CoverManager.RestaurantIDColumn)
-        End Function
-
-        Public Sub SetRestaurantIDNull()
-            Me(Me.tableConfig_CoverManager.RestaurantIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_Articulo_AperturaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_CoverManager.Codigo_Articulo_AperturaColumn)
-        End Function
-
-        Public Sub SetCodigo_Articulo_AperturaNull()
-            Me(Me.tableConfig_CoverManager.Codigo_Articulo_AperturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_FP_CobrosNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_CoverManager.Codigo_FP_CobrosColumn)
-        End Function
-
-        Public Sub SetCodigo_FP_CobrosNull()
-            Me(Me.tableConfig_CoverManager.Codigo_FP_CobrosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonPorDefectoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_CoverManager.SalonPorDefectoColumn)
-        End Function
-
-        Public Sub SetSalonPorDefectoNull()
-            Me(Me.tableConfig_CoverManager.SalonPorDefectoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIntentarAsociarAClienteBDPNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_CoverManager.IntentarAsociarAClienteBDPColumn)
-        End Function
-
-        Public Sub SetIntentarAsociarAClienteBDPNull()
-            Me(Me.tableConfig_CoverManager.IntentarAsociarAClienteBDPColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_CoverManagerRowChangeEvent

@@ -383,19 +383,6 @@ Partial Public Class DsDatosEmpresa_ControlPresencia
             End Set
         End Property
 
-        Public Property MostrarEmpleadosPresentes() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDatosEmpresa_ControlPresencia.MostrarEmpleadosPresentesColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MostrarEmpleadosPresentes' in table 'DatosEmpresa_ControlPresencia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDatosEmpresa_ControlPresencia.MostrarEmpleadosPresentesColumn) = value
-            End Set
-        End Property
-
         Public Property HoraInicial_HorarioNocturno() As Date
             Get
                 Try 
@@ -473,107 +460,6 @@ Partial Public Class DsDatosEmpresa_ControlPresencia
                 Me(Me.tableDatosEmpresa_ControlPresencia.ActivarLogColumn) = value
             End Set
         End Property
-
-        Public Property UrlApi() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDatosEmpresa_ControlPresencia.UrlApiColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'UrlApi' in table 'DatosEmpresa_ControlPresencia' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDatosEmpresa_ControlPresencia.UrlApiColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombreEmpresaNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.NombreEmpresaColumn)
-        End Function
-
-        Public Sub SetNombreEmpresaNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.NombreEmpresaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNifNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.NifColumn)
-        End Function
-
-        Public Sub SetNifNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.NifColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMostrarEmpleadosPresentesNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.MostrarEmpleadosPresentesColumn)
-        End Function
-
-        Public Sub SetMostrarEmpleadosPresentesNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.MostrarEmpleadosPresentesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraInicial_HorarioNocturnoNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.HoraInicial_HorarioNocturnoColumn)
-        End Function
-
-        Public Sub SetHoraInicial_HorarioNocturnoNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.HoraInicial_HorarioNocturnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraFinal_HorarioNocturnoNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.HoraFinal_HorarioNocturnoColumn)
-        End Function
-
-        Public Sub SetHoraFinal_HorarioNocturnoNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.HoraFinal_HorarioNocturnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTokenNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.TokenColumn)
-        End Function
-
-        Public Sub SetTokenNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.TokenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoCheckPointNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.CodigoCheckPointColumn)
-        End Function
-
-        Public Sub SetCodigoCheckPointNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.CodigoCheckPointColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivarLogNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.ActivarLogColumn)
-        End Function
-
-        Public Sub SetActivarLogNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.ActivarLogColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUrlApiNull() As Boolean
-            Return Me.IsNull(Me.tableDatosEmpresa_ControlPresencia.UrlApiColumn)
-        End Function
-
-        Public Sub SetUrlApiNull()
-            Me(Me.tableDatosEmpresa_ControlPresencia.UrlApiColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DatosEmpresa_ControlPresenciaRowChangeEvent

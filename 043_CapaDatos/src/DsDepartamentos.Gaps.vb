@@ -943,19 +943,6 @@ Partial Public Class DsDepartamentos
             End Set
         End Property
 
-        Public Property Tamanyo_PLUS_Vending() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableDepartamentos.Tamanyo_PLUS_VendingColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tamanyo_PLUS_Vending' in table 'Departamentos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDepartamentos.Tamanyo_PLUS_VendingColumn) = value
-            End Set
-        End Property
-
         Public Property Color_Fondo_Vending_Packs() As Integer
             Get
                 Try 
@@ -1034,269 +1021,37 @@ Partial Public Class DsDepartamentos
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableDepartamentos.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableDepartamentos.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_AbreviadaNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Descripcion_AbreviadaColumn)
-        End Function
-
-        Public Sub SetDescripcion_AbreviadaNull()
-            Me(Me.tableDepartamentos.Descripcion_AbreviadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRuta_GraficoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Ruta_GraficoColumn)
-        End Function
-
-        Public Sub SetRuta_GraficoNull()
-            Me(Me.tableDepartamentos.Ruta_GraficoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin1Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Desc_Grafico_Lin1Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin1Null()
-            Me(Me.tableDepartamentos.Desc_Grafico_Lin1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin2Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Desc_Grafico_Lin2Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin2Null()
-            Me(Me.tableDepartamentos.Desc_Grafico_Lin2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin3Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Desc_Grafico_Lin3Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin3Null()
-            Me(Me.tableDepartamentos.Desc_Grafico_Lin3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNivel_ImpresionNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Nivel_ImpresionColumn)
-        End Function
-
-        Public Sub SetNivel_ImpresionNull()
-            Me(Me.tableDepartamentos.Nivel_ImpresionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Agrupacion_GeneralNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Tipo_Agrupacion_GeneralColumn)
-        End Function
-
-        Public Sub SetTipo_Agrupacion_GeneralNull()
-            Me(Me.tableDepartamentos.Tipo_Agrupacion_GeneralColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_FondoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Color_FondoColumn)
-        End Function
-
-        Public Sub SetColor_FondoNull()
-            Me(Me.tableDepartamentos.Color_FondoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_LetraNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Color_LetraColumn)
-        End Function
-
-        Public Sub SetColor_LetraNull()
-            Me(Me.tableDepartamentos.Color_LetraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCon_SubDepartamentosNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Con_SubDepartamentosColumn)
-        End Function
-
-        Public Sub SetCon_SubDepartamentosNull()
-            Me(Me.tableDepartamentos.Con_SubDepartamentosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRuta_Imagen_CartaNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Ruta_Imagen_CartaColumn)
-        End Function
-
-        Public Sub SetRuta_Imagen_CartaNull()
-            Me(Me.tableDepartamentos.Ruta_Imagen_CartaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Idioma1Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Descripcion_Idioma1Column)
-        End Function
-
-        Public Sub SetDescripcion_Idioma1Null()
-            Me(Me.tableDepartamentos.Descripcion_Idioma1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Idioma2Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Descripcion_Idioma2Column)
-        End Function
-
-        Public Sub SetDescripcion_Idioma2Null()
-            Me(Me.tableDepartamentos.Descripcion_Idioma2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Idioma3Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Descripcion_Idioma3Column)
-        End Function
-
-        Public Sub SetDescripcion_Idioma3Null()
-            Me(Me.tableDepartamentos.Descripcion_Idioma3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Idioma4Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Descripcion_Idioma4Column)
-        End Function
-
-        Public Sub SetDescripcion_Idioma4Null()
-            Me(Me.tableDepartamentos.Descripcion_Idioma4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoCartaNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.TipoCartaColumn)
-        End Function
-
-        Public Sub SetTipoCartaNull()
-            Me(Me.tableDepartamentos.TipoCartaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTamanyo_PLUsNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Tamanyo_PLUsColumn)
-        End Function
-
-        Public Sub SetTamanyo_PLUsNull()
-            Me(Me.tableDepartamentos.Tamanyo_PLUsColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDesc_Grafico_Lin1_VendingNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos.Desc_Grafico_Lin1_VendingColumn)
         End Function
 
-        Public Sub SetDesc_Grafico_Lin1_VendingNull()
-            Me(Me.tableDepartamentos.Desc_Grafico_Lin1_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDesc_Grafico_Lin2_VendingNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos.Desc_Grafico_Lin2_VendingColumn)
         End Function
-
-        Public Sub SetDesc_Grafico_Lin2_VendingNull()
-            Me(Me.tableDepartamentos.Desc_Grafico_Lin2_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDesc_Grafico_Lin3_VendingNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos.Desc_Grafico_Lin3_VendingColumn)
         End Function
 
-        Public Sub SetDesc_Grafico_Lin3_VendingNull()
-            Me(Me.tableDepartamentos.Desc_Grafico_Lin3_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsRuta_Grafico_VendingNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos.Ruta_Grafico_VendingColumn)
         End Function
-
-        Public Sub SetRuta_Grafico_VendingNull()
-            Me(Me.tableDepartamentos.Ruta_Grafico_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsColor_Fondo_VendingNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos.Color_Fondo_VendingColumn)
         End Function
 
-        Public Sub SetColor_Fondo_VendingNull()
-            Me(Me.tableDepartamentos.Color_Fondo_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsColor_Letra1_VendingNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos.Color_Letra1_VendingColumn)
         End Function
 
-        Public Sub SetColor_Letra1_VendingNull()
-            Me(Me.tableDepartamentos.Color_Letra1_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAdaptar_Articulos_EnPantalla_VendingNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Adaptar_Articulos_EnPantalla_VendingColumn)
-        End Function
-
-        Public Sub SetAdaptar_Articulos_EnPantalla_VendingNull()
-            Me(Me.tableDepartamentos.Adaptar_Articulos_EnPantalla_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTamanyo_PLUS_VendingNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Tamanyo_PLUS_VendingColumn)
-        End Function
-
-        Public Sub SetTamanyo_PLUS_VendingNull()
-            Me(Me.tableDepartamentos.Tamanyo_PLUS_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_Fondo_Vending_PacksNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Color_Fondo_Vending_PacksColumn)
-        End Function
-
-        Public Sub SetColor_Fondo_Vending_PacksNull()
-            Me(Me.tableDepartamentos.Color_Fondo_Vending_PacksColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_Letra1_Vending_PacksNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Color_Letra1_Vending_PacksColumn)
-        End Function
-
-        Public Sub SetColor_Letra1_Vending_PacksNull()
-            Me(Me.tableDepartamentos.Color_Letra1_Vending_PacksColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsKeyWordsNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.KeyWordsColumn)
-        End Function
-
-        Public Sub SetKeyWordsNull()
-            Me(Me.tableDepartamentos.KeyWordsColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRutaGrafico_SyleNexNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.RutaGrafico_SyleNexColumn)
-        End Function
-
-        Public Sub SetRutaGrafico_SyleNexNull()
-            Me(Me.tableDepartamentos.RutaGrafico_SyleNexColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsColor_Borde_VendingNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos.Color_Borde_VendingColumn)
         End Function
-
-        Public Sub SetColor_Borde_VendingNull()
-            Me(Me.tableDepartamentos.Color_Borde_VendingColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_Borde_Vending_PacksNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos.Color_Borde_Vending_PacksColumn)
-        End Function
-
-        Public Sub SetColor_Borde_Vending_PacksNull()
-            Me(Me.tableDepartamentos.Color_Borde_Vending_PacksColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DepartamentosRowChangeEvent
@@ -1558,19 +1313,6 @@ Partial Public Class DsDepartamentos
             End Set
         End Property
 
-        Public Property Codigo_Idioma() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableDepartamentos_Idiomas_Vending.Codigo_IdiomaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Idioma' in table 'Departamentos_Idiomas_Vending' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDepartamentos_Idiomas_Vending.Codigo_IdiomaColumn) = value
-            End Set
-        End Property
-
         Public Property Descripcion() As String
             Get
                 Try 
@@ -1623,61 +1365,9 @@ Partial Public Class DsDepartamentos
             End Set
         End Property
 
-        Public Function IsDepartamentoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Idiomas_Vending.DepartamentoColumn)
-        End Function
-
-        Public Sub SetDepartamentoNull()
-            Me(Me.tableDepartamentos_Idiomas_Vending.DepartamentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Idiomas_Vending.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDepartamentos_Idiomas_Vending.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_IdiomaNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Idiomas_Vending.Codigo_IdiomaColumn)
-        End Function
-
-        Public Sub SetCodigo_IdiomaNull()
-            Me(Me.tableDepartamentos_Idiomas_Vending.Codigo_IdiomaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos_Idiomas_Vending.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableDepartamentos_Idiomas_Vending.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin1Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Idiomas_Vending.Desc_Grafico_Lin1Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin1Null()
-            Me(Me.tableDepartamentos_Idiomas_Vending.Desc_Grafico_Lin1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin2Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Idiomas_Vending.Desc_Grafico_Lin2Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin2Null()
-            Me(Me.tableDepartamentos_Idiomas_Vending.Desc_Grafico_Lin2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin3Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Idiomas_Vending.Desc_Grafico_Lin3Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin3Null()
-            Me(Me.tableDepartamentos_Idiomas_Vending.Desc_Grafico_Lin3Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Departamentos_Idiomas_VendingRowChangeEvent

@@ -596,58 +596,6 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property Terminal_Desc() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocImpresionAux.Terminal_DescColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal_Desc' in table 'DocImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocImpresionAux.Terminal_DescColumn) = value
-            End Set
-        End Property
-
-        Public Property Cliente_Nombre_Comercial() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocImpresionAux.Cliente_Nombre_ComercialColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cliente_Nombre_Comercial' in table 'DocImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocImpresionAux.Cliente_Nombre_ComercialColumn) = value
-            End Set
-        End Property
-
-        Public Property Cliente_Provincia() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocImpresionAux.Cliente_ProvinciaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cliente_Provincia' in table 'DocImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocImpresionAux.Cliente_ProvinciaColumn) = value
-            End Set
-        End Property
-
-        Public Property Salon_Desc() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocImpresionAux.Salon_DescColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Salon_Desc' in table 'DocImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocImpresionAux.Salon_DescColumn) = value
-            End Set
-        End Property
-
         Public Property Comentario_Repeticiones_TicFac() As String
             Get
                 Try 
@@ -765,19 +713,6 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property JWTImpresion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocImpresionAux.JWTImpresionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'JWTImpresion' in table 'DocImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocImpresionAux.JWTImpresionColumn) = value
-            End Set
-        End Property
-
         Public Property UrlAutofactura() As String
             Get
                 Try 
@@ -804,394 +739,37 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property UrlReviews() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocImpresionAux.UrlReviewsColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'UrlReviews' in table 'DocImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocImpresionAux.UrlReviewsColumn) = value
-            End Set
-        End Property
-
-        Public Function IsTerminal_DescNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Terminal_DescColumn)
-        End Function
-
-        Public Sub SetTerminal_DescNull()
-            Me(Me.tableDocImpresionAux.Terminal_DescColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_Nombre_ComercialNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_Nombre_ComercialColumn)
-        End Function
-
-        Public Sub SetCliente_Nombre_ComercialNull()
-            Me(Me.tableDocImpresionAux.Cliente_Nombre_ComercialColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_ProvinciaNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_ProvinciaColumn)
-        End Function
-
-        Public Sub SetCliente_ProvinciaNull()
-            Me(Me.tableDocImpresionAux.Cliente_ProvinciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalon_DescNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Salon_DescColumn)
-        End Function
-
-        Public Sub SetSalon_DescNull()
-            Me(Me.tableDocImpresionAux.Salon_DescColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComentario_Repeticiones_TicFacNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Comentario_Repeticiones_TicFacColumn)
-        End Function
-
-        Public Sub SetComentario_Repeticiones_TicFacNull()
-            Me(Me.tableDocImpresionAux.Comentario_Repeticiones_TicFacColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTexto_Emision_ComprobanteNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Texto_Emision_ComprobanteColumn)
-        End Function
-
-        Public Sub SetTexto_Emision_ComprobanteNull()
-            Me(Me.tableDocImpresionAux.Texto_Emision_ComprobanteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_BasesNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Total_BasesColumn)
-        End Function
-
-        Public Sub SetTotal_BasesNull()
-            Me(Me.tableDocImpresionAux.Total_BasesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_IVASNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Total_IVASColumn)
-        End Function
-
-        Public Sub SetTotal_IVASNull()
-            Me(Me.tableDocImpresionAux.Total_IVASColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_Cierre_NombreNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Empleado_Cierre_NombreColumn)
-        End Function
-
-        Public Sub SetEmpleado_Cierre_NombreNull()
-            Me(Me.tableDocImpresionAux.Empleado_Cierre_NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRepartidor_NombreNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Repartidor_NombreColumn)
-        End Function
-
-        Public Sub SetRepartidor_NombreNull()
-            Me(Me.tableDocImpresionAux.Repartidor_NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCliente_SDO_Nota_Ultimo_Pedido1Null() As Boolean
             Return Me.IsNull(Me.tableDocImpresionAux.Cliente_SDO_Nota_Ultimo_Pedido1Column)
         End Function
-
-        Public Sub SetCliente_SDO_Nota_Ultimo_Pedido1Null()
-            Me(Me.tableDocImpresionAux.Cliente_SDO_Nota_Ultimo_Pedido1Column) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsCliente_SDO_Nota_Ultimo_Pedido2Null() As Boolean
             Return Me.IsNull(Me.tableDocImpresionAux.Cliente_SDO_Nota_Ultimo_Pedido2Column)
         End Function
 
-        Public Sub SetCliente_SDO_Nota_Ultimo_Pedido2Null()
-            Me(Me.tableDocImpresionAux.Cliente_SDO_Nota_Ultimo_Pedido2Column) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCliente_SDO_Nota_Ultimo_Pedido3Null() As Boolean
             Return Me.IsNull(Me.tableDocImpresionAux.Cliente_SDO_Nota_Ultimo_Pedido3Column)
         End Function
-
-        Public Sub SetCliente_SDO_Nota_Ultimo_Pedido3Null()
-            Me(Me.tableDocImpresionAux.Cliente_SDO_Nota_Ultimo_Pedido3Column) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsCliente_SDO_Nota_Ultimo_Pedido4Null() As Boolean
             Return Me.IsNull(Me.tableDocImpresionAux.Cliente_SDO_Nota_Ultimo_Pedido4Column)
         End Function
 
-        Public Sub SetCliente_SDO_Nota_Ultimo_Pedido4Null()
-            Me(Me.tableDocImpresionAux.Cliente_SDO_Nota_Ultimo_Pedido4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsZona_SDO_DescripcionNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Zona_SDO_DescripcionColumn)
-        End Function
-
-        Public Sub SetZona_SDO_DescripcionNull()
-            Me(Me.tableDocImpresionAux.Zona_SDO_DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_Apertura_NombreNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Empleado_Apertura_NombreColumn)
-        End Function
-
-        Public Sub SetEmpleado_Apertura_NombreNull()
-            Me(Me.tableDocImpresionAux.Empleado_Apertura_NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_Por_ComensalNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Importe_Por_ComensalColumn)
-        End Function
-
-        Public Sub SetImporte_Por_ComensalNull()
-            Me(Me.tableDocImpresionAux.Importe_Por_ComensalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTerminal_Texto_ConsumicionNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Terminal_Texto_ConsumicionColumn)
-        End Function
-
-        Public Sub SetTerminal_Texto_ConsumicionNull()
-            Me(Me.tableDocImpresionAux.Terminal_Texto_ConsumicionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_Tel_FijoNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_Tel_FijoColumn)
-        End Function
-
-        Public Sub SetCliente_Tel_FijoNull()
-            Me(Me.tableDocImpresionAux.Cliente_Tel_FijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_Tel_MovilNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_Tel_MovilColumn)
-        End Function
-
-        Public Sub SetCliente_Tel_MovilNull()
-            Me(Me.tableDocImpresionAux.Cliente_Tel_MovilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_SDO_Tel_FijoNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_SDO_Tel_FijoColumn)
-        End Function
-
-        Public Sub SetCliente_SDO_Tel_FijoNull()
-            Me(Me.tableDocImpresionAux.Cliente_SDO_Tel_FijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_SDO_Tel_MovilNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_SDO_Tel_MovilColumn)
-        End Function
-
-        Public Sub SetCliente_SDO_Tel_MovilNull()
-            Me(Me.tableDocImpresionAux.Cliente_SDO_Tel_MovilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBavel_Comentario1Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Bavel_Comentario1Column)
-        End Function
-
-        Public Sub SetBavel_Comentario1Null()
-            Me(Me.tableDocImpresionAux.Bavel_Comentario1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBavel_Comentario2Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Bavel_Comentario2Column)
-        End Function
-
-        Public Sub SetBavel_Comentario2Null()
-            Me(Me.tableDocImpresionAux.Bavel_Comentario2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBavel_Comentario3Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Bavel_Comentario3Column)
-        End Function
-
-        Public Sub SetBavel_Comentario3Null()
-            Me(Me.tableDocImpresionAux.Bavel_Comentario3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_PrefijoIBANNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_PrefijoIBANColumn)
-        End Function
-
-        Public Sub SetCliente_PrefijoIBANNull()
-            Me(Me.tableDocImpresionAux.Cliente_PrefijoIBANColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_CuentaCorrienteNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_CuentaCorrienteColumn)
-        End Function
-
-        Public Sub SetCliente_CuentaCorrienteNull()
-            Me(Me.tableDocImpresionAux.Cliente_CuentaCorrienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCliente_CCC_MascaraNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Cliente_CCC_MascaraColumn)
-        End Function
-
-        Public Sub SetCliente_CCC_MascaraNull()
-            Me(Me.tableDocImpresionAux.Cliente_CCC_MascaraColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCliente_Nota_Ultimo_Pedido1_SDONull() As Boolean
             Return Me.IsNull(Me.tableDocImpresionAux.Cliente_Nota_Ultimo_Pedido1_SDOColumn)
         End Function
-
-        Public Sub SetCliente_Nota_Ultimo_Pedido1_SDONull()
-            Me(Me.tableDocImpresionAux.Cliente_Nota_Ultimo_Pedido1_SDOColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsCliente_Nota_Ultimo_Pedido2_SDONull() As Boolean
             Return Me.IsNull(Me.tableDocImpresionAux.Cliente_Nota_Ultimo_Pedido2_SDOColumn)
         End Function
 
-        Public Sub SetCliente_Nota_Ultimo_Pedido2_SDONull()
-            Me(Me.tableDocImpresionAux.Cliente_Nota_Ultimo_Pedido2_SDOColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCliente_Nota_Ultimo_Pedido3_SDONull() As Boolean
             Return Me.IsNull(Me.tableDocImpresionAux.Cliente_Nota_Ultimo_Pedido3_SDOColumn)
         End Function
 
-        Public Sub SetCliente_Nota_Ultimo_Pedido3_SDONull()
-            Me(Me.tableDocImpresionAux.Cliente_Nota_Ultimo_Pedido3_SDOColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCliente_Nota_Ultimo_Pedido4_SDONull() As Boolean
             Return Me.IsNull(Me.tableDocImpresionAux.Cliente_Nota_Ultimo_Pedido4_SDOColumn)
         End Function
-
-        Public Sub SetCliente_Nota_Ultimo_Pedido4_SDONull()
-            Me(Me.tableDocImpresionAux.Cliente_Nota_Ultimo_Pedido4_SDOColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_Agrupacion1Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Importe_Agrupacion1Column)
-        End Function
-
-        Public Sub SetImporte_Agrupacion1Null()
-            Me(Me.tableDocImpresionAux.Importe_Agrupacion1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_Agrupacion2Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Importe_Agrupacion2Column)
-        End Function
-
-        Public Sub SetImporte_Agrupacion2Null()
-            Me(Me.tableDocImpresionAux.Importe_Agrupacion2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_Agrupacion3Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Importe_Agrupacion3Column)
-        End Function
-
-        Public Sub SetImporte_Agrupacion3Null()
-            Me(Me.tableDocImpresionAux.Importe_Agrupacion3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_Dto_LineasNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Importe_Dto_LineasColumn)
-        End Function
-
-        Public Sub SetImporte_Dto_LineasNull()
-            Me(Me.tableDocImpresionAux.Importe_Dto_LineasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_Dto_TotalNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Importe_Dto_TotalColumn)
-        End Function
-
-        Public Sub SetImporte_Dto_TotalNull()
-            Me(Me.tableDocImpresionAux.Importe_Dto_TotalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComent_Seg_Imp_1Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Coment_Seg_Imp_1Column)
-        End Function
-
-        Public Sub SetComent_Seg_Imp_1Null()
-            Me(Me.tableDocImpresionAux.Coment_Seg_Imp_1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComent_Seg_Imp_2Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Coment_Seg_Imp_2Column)
-        End Function
-
-        Public Sub SetComent_Seg_Imp_2Null()
-            Me(Me.tableDocImpresionAux.Coment_Seg_Imp_2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComent_Seg_Imp_3Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Coment_Seg_Imp_3Column)
-        End Function
-
-        Public Sub SetComent_Seg_Imp_3Null()
-            Me(Me.tableDocImpresionAux.Coment_Seg_Imp_3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComent_Seg_Imp_4Null() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Coment_Seg_Imp_4Column)
-        End Function
-
-        Public Sub SetComent_Seg_Imp_4Null()
-            Me(Me.tableDocImpresionAux.Coment_Seg_Imp_4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsYoin_CodigoNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Yoin_CodigoColumn)
-        End Function
-
-        Public Sub SetYoin_CodigoNull()
-            Me(Me.tableDocImpresionAux.Yoin_CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsYoin_PuntosNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Yoin_PuntosColumn)
-        End Function
-
-        Public Sub SetYoin_PuntosNull()
-            Me(Me.tableDocImpresionAux.Yoin_PuntosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsJWTImpresionNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.JWTImpresionColumn)
-        End Function
-
-        Public Sub SetJWTImpresionNull()
-            Me(Me.tableDocImpresionAux.JWTImpresionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUrlAutofacturaNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.UrlAutofacturaColumn)
-        End Function
-
-        Public Sub SetUrlAutofacturaNull()
-            Me(Me.tableDocImpresionAux.UrlAutofacturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_Fiscal_LargoNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.Nombre_Fiscal_LargoColumn)
-        End Function
-
-        Public Sub SetNombre_Fiscal_LargoNull()
-            Me(Me.tableDocImpresionAux.Nombre_Fiscal_LargoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUrlReviewsNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux.UrlReviewsColumn)
-        End Function
-
-        Public Sub SetUrlReviewsNull()
-            Me(Me.tableDocImpresionAux.UrlReviewsColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DocImpresionAuxRowChangeEvent
@@ -3337,19 +2915,6 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property Terminal_Albaran() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableSubLineasVisuales.Terminal_AlbaranColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal_Albaran' in table 'SubLineasVisuales' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSubLineasVisuales.Terminal_AlbaranColumn) = value
-            End Set
-        End Property
-
         Public Property Fecha_Albaran() As Date
             Get
                 Try 
@@ -3659,19 +3224,6 @@ Partial Public Class DsDocumentos
             End Get
             Set
                 Me(Me.tableSubLineasVisuales.TyCD3Column) = value
-            End Set
-        End Property
-
-        Public Property ConSuplementos() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableSubLineasVisuales.ConSuplementosColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ConSuplementos' in table 'SubLineasVisuales' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSubLineasVisuales.ConSuplementosColumn) = value
             End Set
         End Property
 
@@ -4838,141 +4390,25 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableVistaListadoEspecial7.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableVistaListadoEspecial7.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableVistaListadoEspecial7.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableVistaListadoEspecial7.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableVistaListadoEspecial7.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableVistaListadoEspecial7.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableVistaListadoEspecial7.FechaColumn)
         End Function
 
-        Public Sub SetFechaNull()
-            Me(Me.tableVistaListadoEspecial7.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableVistaListadoEspecial7.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableVistaListadoEspecial7.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableVistaListadoEspecial7.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableVistaListadoEspecial7.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Real_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.Total_Real_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_Real_LineaNull()
-            Me(Me.tableVistaListadoEspecial7.Total_Real_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.Numero_DocumentoColumn)
-        End Function
-
-        Public Sub SetNumero_DocumentoNull()
-            Me(Me.tableVistaListadoEspecial7.Numero_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableVistaListadoEspecial7.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsNombre_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableVistaListadoEspecial7.Nombre_ClienteColumn)
         End Function
 
-        Public Sub SetNombre_ClienteNull()
-            Me(Me.tableVistaListadoEspecial7.Nombre_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDireccion_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.Direccion_ClienteColumn)
-        End Function
-
-        Public Sub SetDireccion_ClienteNull()
-            Me(Me.tableVistaListadoEspecial7.Direccion_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPoblacion_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableVistaListadoEspecial7.Poblacion_ClienteColumn)
         End Function
-
-        Public Sub SetPoblacion_ClienteNull()
-            Me(Me.tableVistaListadoEspecial7.Poblacion_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCIF_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.CIF_ClienteColumn)
-        End Function
-
-        Public Sub SetCIF_ClienteNull()
-            Me(Me.tableVistaListadoEspecial7.CIF_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTel_FijoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaListadoEspecial7.Tel_FijoColumn)
-        End Function
-
-        Public Sub SetTel_FijoNull()
-            Me(Me.tableVistaListadoEspecial7.Tel_FijoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class VistaListadoEspecial7RowChangeEvent
@@ -5736,45 +5172,6 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property Total_A_Pagar() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableVistaDocRemesasHosSEPA.Total_A_PagarColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total_A_Pagar' in table 'VistaDocRemesasHosSEPA' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVistaDocRemesasHosSEPA.Total_A_PagarColumn) = value
-            End Set
-        End Property
-
-        Public Property Comentario_Error() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVistaDocRemesasHosSEPA.Comentario_ErrorColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario_Error' in table 'VistaDocRemesasHosSEPA' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVistaDocRemesasHosSEPA.Comentario_ErrorColumn) = value
-            End Set
-        End Property
-
-        Public Property Importe_Pagado() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableVistaDocRemesasHosSEPA.Importe_PagadoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Importe_Pagado' in table 'VistaDocRemesasHosSEPA' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVistaDocRemesasHosSEPA.Importe_PagadoColumn) = value
-            End Set
-        End Property
-
         Public Property Fecha_Sistema() As Date
             Get
                 Try 
@@ -5787,46 +5184,6 @@ Partial Public Class DsDocumentos
                 Me(Me.tableVistaDocRemesasHosSEPA.Fecha_SistemaColumn) = value
             End Set
         End Property
-
-        Public Function IsSeleccionNull() As Boolean
-            Return Me.IsNull(Me.tableVistaDocRemesasHosSEPA.SeleccionColumn)
-        End Function
-
-        Public Sub SetSeleccionNull()
-            Me(Me.tableVistaDocRemesasHosSEPA.SeleccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_PendienteNull() As Boolean
-            Return Me.IsNull(Me.tableVistaDocRemesasHosSEPA.Importe_PendienteColumn)
-        End Function
-
-        Public Sub SetImporte_PendienteNull()
-            Me(Me.tableVistaDocRemesasHosSEPA.Importe_PendienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_A_PagarNull() As Boolean
-            Return Me.IsNull(Me.tableVistaDocRemesasHosSEPA.Total_A_PagarColumn)
-        End Function
-
-        Public Sub SetTotal_A_PagarNull()
-            Me(Me.tableVistaDocRemesasHosSEPA.Total_A_PagarColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComentario_ErrorNull() As Boolean
-            Return Me.IsNull(Me.tableVistaDocRemesasHosSEPA.Comentario_ErrorColumn)
-        End Function
-
-        Public Sub SetComentario_ErrorNull()
-            Me(Me.tableVistaDocRemesasHosSEPA.Comentario_ErrorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_PagadoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaDocRemesasHosSEPA.Importe_PagadoColumn)
-        End Function
-
-        Public Sub SetImporte_PagadoNull()
-            Me(Me.tableVistaDocRemesasHosSEPA.Importe_PagadoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class VistaDocRemesasHosSEPARowChangeEvent
@@ -6216,141 +5573,9 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocumentos_Pagos.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocumentos_Pagos.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDocumentos_Pagos.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsForma_PagoNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_Pagos.Forma_PagoColumn)
         End Function
-
-        Public Sub SetForma_PagoNull()
-            Me(Me.tableDocumentos_Pagos.Forma_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_PagoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.Importe_PagoColumn)
-        End Function
-
-        Public Sub SetImporte_PagoNull()
-            Me(Me.tableDocumentos_Pagos.Importe_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_PagoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.Fecha_PagoColumn)
-        End Function
-
-        Public Sub SetFecha_PagoNull()
-            Me(Me.tableDocumentos_Pagos.Fecha_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTPV_PagoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.TPV_PagoColumn)
-        End Function
-
-        Public Sub SetTPV_PagoNull()
-            Me(Me.tableDocumentos_Pagos.TPV_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPago_AplazadoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.Pago_AplazadoColumn)
-        End Function
-
-        Public Sub SetPago_AplazadoNull()
-            Me(Me.tableDocumentos_Pagos.Pago_AplazadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCobro_De_Remesa_PagoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.Cobro_De_Remesa_PagoColumn)
-        End Function
-
-        Public Sub SetCobro_De_Remesa_PagoNull()
-            Me(Me.tableDocumentos_Pagos.Cobro_De_Remesa_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIdPagoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.IdPagoColumn)
-        End Function
-
-        Public Sub SetIdPagoNull()
-            Me(Me.tableDocumentos_Pagos.IdPagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEstadoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.EstadoColumn)
-        End Function
-
-        Public Sub SetEstadoNull()
-            Me(Me.tableDocumentos_Pagos.EstadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleadoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.EmpleadoColumn)
-        End Function
-
-        Public Sub SetEmpleadoNull()
-            Me(Me.tableDocumentos_Pagos.EmpleadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEntregadoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.EntregadoColumn)
-        End Function
-
-        Public Sub SetEntregadoNull()
-            Me(Me.tableDocumentos_Pagos.EntregadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCambioNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.CambioColumn)
-        End Function
-
-        Public Sub SetCambioNull()
-            Me(Me.tableDocumentos_Pagos.CambioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMetaInfoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.MetaInfoColumn)
-        End Function
-
-        Public Sub SetMetaInfoNull()
-            Me(Me.tableDocumentos_Pagos.MetaInfoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOrigenNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.OrigenColumn)
-        End Function
-
-        Public Sub SetOrigenNull()
-            Me(Me.tableDocumentos_Pagos.OrigenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDevolucionNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Pagos.DevolucionColumn)
-        End Function
-
-        Public Sub SetDevolucionNull()
-            Me(Me.tableDocumentos_Pagos.DevolucionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Documentos_PagosRowChangeEvent
@@ -8757,19 +7982,6 @@ Partial Public Class DsDocumentos
             End Get
             Set
                 Me(Me.tableDocumentos_Cabecera.Fecha_Fra_RectificadaColumn) = value
-            End Set
-        End Property
-
-        Public Property Fra_Rectificada_Serie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocumentos_Cabecera.Fra_Rectificada_SerieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fra_Rectificada_Serie' in table 'Documentos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocumentos_Cabecera.Fra_Rectificada_SerieColumn) = value
             End Set
         End Property
 
@@ -11594,19 +10806,6 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property Terminal_Albaran() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocumentos_Lineas.Terminal_AlbaranColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal_Albaran' in table 'Documentos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocumentos_Lineas.Terminal_AlbaranColumn) = value
-            End Set
-        End Property
-
         Public Property Serie_Albaran() As String
             Get
                 Try 
@@ -11929,19 +11128,6 @@ Partial Public Class DsDocumentos
             End Get
             Set
                 Me(Me.tableDocumentos_Lineas.Temporada_ActivaColumn) = value
-            End Set
-        End Property
-
-        Public Property ConSuplementos() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocumentos_Lineas.ConSuplementosColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ConSuplementos' in table 'Documentos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocumentos_Lineas.ConSuplementosColumn) = value
             End Set
         End Property
 
@@ -13599,165 +12785,21 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocumentos_Packs.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocumentos_Packs.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_DocumentosNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.Linea_DocumentosColumn)
-        End Function
-
-        Public Sub SetLinea_DocumentosNull()
-            Me(Me.tableDocumentos_Packs.Linea_DocumentosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDocumentos_Packs.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableDocumentos_Packs.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_Packs.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableDocumentos_Packs.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_Packs.FechaColumn)
         End Function
 
-        Public Sub SetFechaNull()
-            Me(Me.tableDocumentos_Packs.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableDocumentos_Packs.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_Packs.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableDocumentos_Packs.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableDocumentos_Packs.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_Packs.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableDocumentos_Packs.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.Total_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_LineaNull()
-            Me(Me.tableDocumentos_Packs.Total_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Con_Rec_DtoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.Total_Con_Rec_DtoColumn)
-        End Function
-
-        Public Sub SetTotal_Con_Rec_DtoNull()
-            Me(Me.tableDocumentos_Packs.Total_Con_Rec_DtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableDocumentos_Packs.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsInvitacionNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.InvitacionColumn)
-        End Function
-
-        Public Sub SetInvitacionNull()
-            Me(Me.tableDocumentos_Packs.InvitacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPersonalNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.PersonalColumn)
-        End Function
-
-        Public Sub SetPersonalNull()
-            Me(Me.tableDocumentos_Packs.PersonalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLU_PrincipalNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.PLU_PrincipalColumn)
-        End Function
-
-        Public Sub SetPLU_PrincipalNull()
-            Me(Me.tableDocumentos_Packs.PLU_PrincipalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGrupoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.GrupoColumn)
-        End Function
-
-        Public Sub SetGrupoNull()
-            Me(Me.tableDocumentos_Packs.GrupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSumarPrecioNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.SumarPrecioColumn)
-        End Function
-
-        Public Sub SetSumarPrecioNull()
-            Me(Me.tableDocumentos_Packs.SumarPrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGUID_ItemNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Packs.GUID_ItemColumn)
-        End Function
-
-        Public Sub SetGUID_ItemNull()
-            Me(Me.tableDocumentos_Packs.GUID_ItemColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Documentos_PacksRowChangeEvent
@@ -15554,19 +14596,6 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property Terminal_Albaran() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableSubLineasAlbaran.Terminal_AlbaranColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal_Albaran' in table 'SubLineasAlbaran' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSubLineasAlbaran.Terminal_AlbaranColumn) = value
-            End Set
-        End Property
-
         Public Property Fecha_Albaran() As Date
             Get
                 Try 
@@ -15967,19 +14996,6 @@ Partial Public Class DsDocumentos
             End Get
             Set
                 Me(Me.tableSubLineasAlbaran.Temporada_ActivaColumn) = value
-            End Set
-        End Property
-
-        Public Property ConSuplementos() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableSubLineasAlbaran.ConSuplementosColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ConSuplementos' in table 'SubLineasAlbaran' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSubLineasAlbaran.ConSuplementosColumn) = value
             End Set
         End Property
 
@@ -17073,173 +16089,17 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocumentos_Fastfood.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocumentos_Fastfood.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_DocumentosNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.Linea_DocumentosColumn)
-        End Function
-
-        Public Sub SetLinea_DocumentosNull()
-            Me(Me.tableDocumentos_Fastfood.Linea_DocumentosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDocumentos_Fastfood.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableDocumentos_Fastfood.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_Fastfood.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableDocumentos_Fastfood.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_Fastfood.FechaColumn)
         End Function
 
-        Public Sub SetFechaNull()
-            Me(Me.tableDocumentos_Fastfood.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMitadNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.MitadColumn)
-        End Function
-
-        Public Sub SetMitadNull()
-            Me(Me.tableDocumentos_Fastfood.MitadColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableDocumentos_Fastfood.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_Fastfood.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableDocumentos_Fastfood.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableDocumentos_Fastfood.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEs_FijoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.Es_FijoColumn)
-        End Function
-
-        Public Sub SetEs_FijoNull()
-            Me(Me.tableDocumentos_Fastfood.Es_FijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Con_Rec_DtoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.Total_Con_Rec_DtoColumn)
-        End Function
-
-        Public Sub SetTotal_Con_Rec_DtoNull()
-            Me(Me.tableDocumentos_Fastfood.Total_Con_Rec_DtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableDocumentos_Fastfood.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsInvitacionNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.InvitacionColumn)
-        End Function
-
-        Public Sub SetInvitacionNull()
-            Me(Me.tableDocumentos_Fastfood.InvitacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPersonalNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.PersonalColumn)
-        End Function
-
-        Public Sub SetPersonalNull()
-            Me(Me.tableDocumentos_Fastfood.PersonalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLU_PrincipalNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.PLU_PrincipalColumn)
-        End Function
-
-        Public Sub SetPLU_PrincipalNull()
-            Me(Me.tableDocumentos_Fastfood.PLU_PrincipalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLU_Mitad2Null() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.PLU_Mitad2Column)
-        End Function
-
-        Public Sub SetPLU_Mitad2Null()
-            Me(Me.tableDocumentos_Fastfood.PLU_Mitad2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMitad_Base_ComunNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.Mitad_Base_ComunColumn)
-        End Function
-
-        Public Sub SetMitad_Base_ComunNull()
-            Me(Me.tableDocumentos_Fastfood.Mitad_Base_ComunColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUds_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.Uds_FastfoodColumn)
-        End Function
-
-        Public Sub SetUds_FastfoodNull()
-            Me(Me.tableDocumentos_Fastfood.Uds_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGUID_ItemNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Fastfood.GUID_ItemColumn)
-        End Function
-
-        Public Sub SetGUID_ItemNull()
-            Me(Me.tableDocumentos_Fastfood.GUID_ItemColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Documentos_FastfoodRowChangeEvent
@@ -17664,93 +16524,13 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocumentos_LotesNSerie.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocumentos_LotesNSerie.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDocumentos_LotesNSerie.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSublineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.SublineaColumn)
-        End Function
-
-        Public Sub SetSublineaNull()
-            Me(Me.tableDocumentos_LotesNSerie.SublineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableDocumentos_LotesNSerie.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_LotesNSerie.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableDocumentos_LotesNSerie.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableDocumentos_LotesNSerie.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableDocumentos_LotesNSerie.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableDocumentos_LotesNSerie.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableDocumentos_LotesNSerie.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLoteNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.LoteColumn)
-        End Function
-
-        Public Sub SetLoteNull()
-            Me(Me.tableDocumentos_LotesNSerie.LoteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsN_SerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesNSerie.N_SerieColumn)
-        End Function
-
-        Public Sub SetN_SerieNull()
-            Me(Me.tableDocumentos_LotesNSerie.N_SerieColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Documentos_LotesNSerieRowChangeEvent
@@ -17973,30 +16753,6 @@ Partial Public Class DsDocumentos
                 Me(Me.tableDocumentos_Menus.Linea_DocumentosColumn) = value
             End Set
         End Property
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Menus.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocumentos_Menus.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Menus.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocumentos_Menus.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_DocumentosNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_Menus.Linea_DocumentosColumn)
-        End Function
-
-        Public Sub SetLinea_DocumentosNull()
-            Me(Me.tableDocumentos_Menus.Linea_DocumentosColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Documentos_MenusRowChangeEvent
@@ -19010,245 +17766,25 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableVistaConsumosClientesTPV.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableVistaConsumosClientesTPV.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableVistaConsumosClientesTPV.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableVistaConsumosClientesTPV.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableVistaConsumosClientesTPV.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableVistaConsumosClientesTPV.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableVistaConsumosClientesTPV.FechaColumn)
         End Function
 
-        Public Sub SetFechaNull()
-            Me(Me.tableVistaConsumosClientesTPV.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableVistaConsumosClientesTPV.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableVistaConsumosClientesTPV.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableVistaConsumosClientesTPV.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableVistaConsumosClientesTPV.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBaseNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.BaseColumn)
-        End Function
-
-        Public Sub SetBaseNull()
-            Me(Me.tableVistaConsumosClientesTPV.BaseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_IVANull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Importe_IVAColumn)
-        End Function
-
-        Public Sub SetImporte_IVANull()
-            Me(Me.tableVistaConsumosClientesTPV.Importe_IVAColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIVA_IncluidoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.IVA_IncluidoColumn)
-        End Function
-
-        Public Sub SetIVA_IncluidoNull()
-            Me(Me.tableVistaConsumosClientesTPV.IVA_IncluidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Total_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_LineaNull()
-            Me(Me.tableVistaConsumosClientesTPV.Total_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableVistaConsumosClientesTPV.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodFamiliaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.CodFamiliaColumn)
-        End Function
-
-        Public Sub SetCodFamiliaNull()
-            Me(Me.tableVistaConsumosClientesTPV.CodFamiliaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodSubfamiliaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.CodSubfamiliaColumn)
-        End Function
-
-        Public Sub SetCodSubfamiliaNull()
-            Me(Me.tableVistaConsumosClientesTPV.CodSubfamiliaColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableVistaConsumosClientesTPV.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableVistaConsumosClientesTPV.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_MarcaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Codigo_MarcaColumn)
-        End Function
-
-        Public Sub SetCodigo_MarcaNull()
-            Me(Me.tableVistaConsumosClientesTPV.Codigo_MarcaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_TipoArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Codigo_TipoArticuloColumn)
-        End Function
-
-        Public Sub SetCodigo_TipoArticuloNull()
-            Me(Me.tableVistaConsumosClientesTPV.Codigo_TipoArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPMCNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.PMCColumn)
-        End Function
-
-        Public Sub SetPMCNull()
-            Me(Me.tableVistaConsumosClientesTPV.PMCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLU_Aux_CombinadoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.PLU_Aux_CombinadoColumn)
-        End Function
-
-        Public Sub SetPLU_Aux_CombinadoNull()
-            Me(Me.tableVistaConsumosClientesTPV.PLU_Aux_CombinadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_BaseNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Descripcion_BaseColumn)
-        End Function
-
-        Public Sub SetDescripcion_BaseNull()
-            Me(Me.tableVistaConsumosClientesTPV.Descripcion_BaseColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcion_AuxiliarNull() As Boolean
             Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Descripcion_AuxiliarColumn)
         End Function
-
-        Public Sub SetDescripcion_AuxiliarNull()
-            Me(Me.tableVistaConsumosClientesTPV.Descripcion_AuxiliarColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Base_Comb_Con_Rec_DtoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Total_Base_Comb_Con_Rec_DtoColumn)
-        End Function
-
-        Public Sub SetTotal_Base_Comb_Con_Rec_DtoNull()
-            Me(Me.tableVistaConsumosClientesTPV.Total_Base_Comb_Con_Rec_DtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Aux_Comb_Con_Rec_DtoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Total_Aux_Comb_Con_Rec_DtoColumn)
-        End Function
-
-        Public Sub SetTotal_Aux_Comb_Con_Rec_DtoNull()
-            Me(Me.tableVistaConsumosClientesTPV.Total_Aux_Comb_Con_Rec_DtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Con_Rec_DtoNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Total_Con_Rec_DtoColumn)
-        End Function
-
-        Public Sub SetTotal_Con_Rec_DtoNull()
-            Me(Me.tableVistaConsumosClientesTPV.Total_Con_Rec_DtoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIVANull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.IVAColumn)
-        End Function
-
-        Public Sub SetIVANull()
-            Me(Me.tableVistaConsumosClientesTPV.IVAColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Aux_Comb_Real_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Total_Aux_Comb_Real_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_Aux_Comb_Real_LineaNull()
-            Me(Me.tableVistaConsumosClientesTPV.Total_Aux_Comb_Real_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Base_Comb_Real_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Total_Base_Comb_Real_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_Base_Comb_Real_LineaNull()
-            Me(Me.tableVistaConsumosClientesTPV.Total_Base_Comb_Real_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_Real_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableVistaConsumosClientesTPV.Total_Real_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_Real_LineaNull()
-            Me(Me.tableVistaConsumosClientesTPV.Total_Real_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class VistaConsumosClientesTPVRowChangeEvent
@@ -19589,22 +18125,6 @@ Partial Public Class DsDocumentos
                 Me(Me.tableDocPagosImpresionAux.NumeroColumn) = value
             End Set
         End Property
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocPagosImpresionAux.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocPagosImpresionAux.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocPagosImpresionAux.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocPagosImpresionAux.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DocPagosImpresionAuxRowChangeEvent
@@ -20111,30 +18631,6 @@ Partial Public Class DsDocumentos
                 Me(Me.tableDocumentos_NSerieImpresionAux.LineaColumn) = value
             End Set
         End Property
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_NSerieImpresionAux.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocumentos_NSerieImpresionAux.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_NSerieImpresionAux.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocumentos_NSerieImpresionAux.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_NSerieImpresionAux.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDocumentos_NSerieImpresionAux.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Documentos_NSerieImpresionAuxRowChangeEvent
@@ -20357,30 +18853,6 @@ Partial Public Class DsDocumentos
                 Me(Me.tableDocumentos_LotesImpresionAux.LineaColumn) = value
             End Set
         End Property
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesImpresionAux.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocumentos_LotesImpresionAux.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesImpresionAux.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocumentos_LotesImpresionAux.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocumentos_LotesImpresionAux.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDocumentos_LotesImpresionAux.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Documentos_LotesImpresionAuxRowChangeEvent
@@ -20579,22 +19051,6 @@ Partial Public Class DsDocumentos
                 Me(Me.tableDocImpresionAux_Propinas.NumeroColumn) = value
             End Set
         End Property
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux_Propinas.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocImpresionAux_Propinas.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocImpresionAux_Propinas.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocImpresionAux_Propinas.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DocImpresionAux_PropinasRowChangeEvent

@@ -316,32 +316,6 @@ Partial Public Class DsDocumentosIdioma
             End Set
         End Property
 
-        Public Property Codigo_Idioma() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocLinSupleIdiomaImpresionAux.Codigo_IdiomaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Idioma' in table 'DocLinSupleIdiomaImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocLinSupleIdiomaImpresionAux.Codigo_IdiomaColumn) = value
-            End Set
-        End Property
-
-        Public Property Descripcion_General() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocLinSupleIdiomaImpresionAux.Descripcion_GeneralColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_General' in table 'DocLinSupleIdiomaImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocLinSupleIdiomaImpresionAux.Descripcion_GeneralColumn) = value
-            End Set
-        End Property
-
         Public Property Descripcion_Proporcion_1() As String
             Get
                 Try 
@@ -456,19 +430,6 @@ Partial Public Class DsDocumentosIdioma
             End Get
             Set
                 Me(Me.tableDocLinSupleIdiomaImpresionAux.Descripcion_Proporcion_9Column) = value
-            End Set
-        End Property
-
-        Public Property TipoOpcionIdioma_Ppal() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocLinSupleIdiomaImpresionAux.TipoOpcionIdioma_PpalColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoOpcionIdioma_Ppal' in table 'DocLinSupleIdiomaImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocLinSupleIdiomaImpresionAux.TipoOpcionIdioma_PpalColumn) = value
             End Set
         End Property
 
@@ -918,32 +879,6 @@ Partial Public Class DsDocumentosIdioma
             End Set
         End Property
 
-        Public Property Codigo_Idioma() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocLinIdiomaFRAImpresionAux.Codigo_IdiomaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Idioma' in table 'DocLinIdiomaFRAImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocLinIdiomaFRAImpresionAux.Codigo_IdiomaColumn) = value
-            End Set
-        End Property
-
-        Public Property Descripcion_General() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_GeneralColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_General' in table 'DocLinIdiomaFRAImpresionAux' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_GeneralColumn) = value
-            End Set
-        End Property
-
         Public Property Descripcion_Proporcion_1() As String
             Get
                 Try 
@@ -1074,165 +1009,13 @@ Partial Public Class DsDocumentosIdioma
             End Set
         End Property
 
-        Public Function IsCodSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.CodSerieColumn)
-        End Function
-
-        Public Sub SetCodSerieNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.CodSerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.CodNumeroColumn)
-        End Function
-
-        Public Sub SetCodNumeroNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.CodNumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_IdiomaNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Codigo_IdiomaColumn)
-        End Function
-
-        Public Sub SetCodigo_IdiomaNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Codigo_IdiomaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_GeneralNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_GeneralColumn)
-        End Function
-
-        Public Sub SetDescripcion_GeneralNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_GeneralColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_1Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_1Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_1Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_2Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_2Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_2Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_3Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_3Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_3Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_4Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_4Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_4Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_5Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_5Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_5Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_6Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_6Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_6Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_6Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_7Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_7Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_7Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_7Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_8Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_8Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_8Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_Proporcion_9Null() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_9Column)
-        End Function
-
-        Public Sub SetDescripcion_Proporcion_9Null()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Descripcion_Proporcion_9Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Opcion_IdiomaNull() As Boolean
-            Return Me.IsNull(Me.tableDocLinIdiomaFRAImpresionAux.Tipo_Opcion_IdiomaColumn)
-        End Function
-
-        Public Sub SetTipo_Opcion_IdiomaNull()
-            Me(Me.tableDocLinIdiomaFRAImpresionAux.Tipo_Opcion_IdiomaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DocLinIdiomaFRAImpresionAuxRowChangeEvent

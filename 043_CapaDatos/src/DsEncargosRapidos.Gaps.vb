@@ -365,32 +365,6 @@ Partial Public Class DsEncargosRapidos
             End Set
         End Property
 
-        Public Property Fecha_Encargo() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableEncargosRapidos_Cabecera.Fecha_EncargoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Encargo' in table 'EncargosRapidos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEncargosRapidos_Cabecera.Fecha_EncargoColumn) = value
-            End Set
-        End Property
-
-        Public Property Fecha_Creacion() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableEncargosRapidos_Cabecera.Fecha_CreacionColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Creacion' in table 'EncargosRapidos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEncargosRapidos_Cabecera.Fecha_CreacionColumn) = value
-            End Set
-        End Property
-
         Public Property Codigo_Cliente() As Decimal
             Get
                 Try 
@@ -469,98 +443,9 @@ Partial Public Class DsEncargosRapidos
             End Set
         End Property
 
-        Public Property Hora_Encargo() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableEncargosRapidos_Cabecera.Hora_EncargoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Encargo' in table 'EncargosRapidos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEncargosRapidos_Cabecera.Hora_EncargoColumn) = value
-            End Set
-        End Property
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableEncargosRapidos_Cabecera.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_EncargoNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.Fecha_EncargoColumn)
-        End Function
-
-        Public Sub SetFecha_EncargoNull()
-            Me(Me.tableEncargosRapidos_Cabecera.Fecha_EncargoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_CreacionNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.Fecha_CreacionColumn)
-        End Function
-
-        Public Sub SetFecha_CreacionNull()
-            Me(Me.tableEncargosRapidos_Cabecera.Fecha_CreacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableEncargosRapidos_Cabecera.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombre_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.Nombre_ClienteColumn)
         End Function
-
-        Public Sub SetNombre_ClienteNull()
-            Me(Me.tableEncargosRapidos_Cabecera.Nombre_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefonoNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.TelefonoColumn)
-        End Function
-
-        Public Sub SetTelefonoNull()
-            Me(Me.tableEncargosRapidos_Cabecera.TelefonoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.HoraColumn)
-        End Function
-
-        Public Sub SetHoraNull()
-            Me(Me.tableEncargosRapidos_Cabecera.HoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMinutosNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.MinutosColumn)
-        End Function
-
-        Public Sub SetMinutosNull()
-            Me(Me.tableEncargosRapidos_Cabecera.MinutosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableEncargosRapidos_Cabecera.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_EncargoNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Cabecera.Hora_EncargoColumn)
-        End Function
-
-        Public Sub SetHora_EncargoNull()
-            Me(Me.tableEncargosRapidos_Cabecera.Hora_EncargoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class EncargosRapidos_CabeceraRowChangeEvent
@@ -935,77 +820,17 @@ Partial Public Class DsEncargosRapidos
             End Set
         End Property
 
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Lineas.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableEncargosRapidos_Lineas.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableEncargosRapidos_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Lineas.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableEncargosRapidos_Lineas.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableEncargosRapidos_Lineas.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableEncargosRapidos_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Lineas.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableEncargosRapidos_Lineas.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableEncargosRapidos_Lineas.PrecioColumn)
         End Function
 
-        Public Sub SetPrecioNull()
-            Me(Me.tableEncargosRapidos_Lineas.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ProporcionNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Lineas.Numero_ProporcionColumn)
-        End Function
-
-        Public Sub SetNumero_ProporcionNull()
-            Me(Me.tableEncargosRapidos_Lineas.Numero_ProporcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableEncargosRapidos_Lineas.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableEncargosRapidos_Lineas.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableEncargosRapidos_Lineas.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableEncargosRapidos_Lineas.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class EncargosRapidos_LineasRowChangeEvent

@@ -370,19 +370,6 @@ Partial Public Class DsEstadosComanda
             End Set
         End Property
 
-        Public Property CodEstado() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableEstadoElementos.CodEstadoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodEstado' in table 'EstadoElementos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEstadoElementos.CodEstadoColumn) = value
-            End Set
-        End Property
-
         Public Property Terminal() As Decimal
             Get
                 Try 
@@ -461,19 +448,6 @@ Partial Public Class DsEstadosComanda
             End Set
         End Property
 
-        Public Property NumReferencia() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableEstadoElementos.NumReferenciaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumReferencia' in table 'EstadoElementos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEstadoElementos.NumReferenciaColumn) = value
-            End Set
-        End Property
-
         Public Property TipoComanda() As Decimal
             Get
                 Try 
@@ -487,93 +461,13 @@ Partial Public Class DsEstadosComanda
             End Set
         End Property
 
-        Public Function IsidNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.idColumn)
-        End Function
-
-        Public Sub SetidNull()
-            Me(Me.tableEstadoElementos.idColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableEstadoElementos.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableEstadoElementos.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodEstadoNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.CodEstadoColumn)
-        End Function
-
-        Public Sub SetCodEstadoNull()
-            Me(Me.tableEstadoElementos.CodEstadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableEstadoElementos.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableEstadoElementos.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumComandaCocinaNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.NumComandaCocinaColumn)
-        End Function
-
-        Public Sub SetNumComandaCocinaNull()
-            Me(Me.tableEstadoElementos.NumComandaCocinaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNivelNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.NivelColumn)
-        End Function
-
-        Public Sub SetNivelNull()
-            Me(Me.tableEstadoElementos.NivelColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableEstadoElementos.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSubLineaNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.SubLineaColumn)
-        End Function
-
-        Public Sub SetSubLineaNull()
-            Me(Me.tableEstadoElementos.SubLineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableEstadoElementos.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.NumReferenciaColumn)
-        End Function
-
-        Public Sub SetNumReferenciaNull()
-            Me(Me.tableEstadoElementos.NumReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoComandaNull() As Boolean
-            Return Me.IsNull(Me.tableEstadoElementos.TipoComandaColumn)
-        End Function
-
-        Public Sub SetTipoComandaNull()
-            Me(Me.tableEstadoElementos.TipoComandaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class EstadoElementosRowChangeEvent

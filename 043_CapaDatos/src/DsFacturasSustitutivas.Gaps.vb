@@ -394,45 +394,6 @@ Partial Public Class DsFacturasSustitutivas
             End Set
         End Property
 
-        Public Property DocSerie() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSustitutivasSublineasImpresion.DocSerieColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DocSerie' in table 'SustitutivasSublineasImpresion' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSustitutivasSublineasImpresion.DocSerieColumn) = value
-            End Set
-        End Property
-
-        Public Property DocNumero() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableSustitutivasSublineasImpresion.DocNumeroColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DocNumero' in table 'SustitutivasSublineasImpresion' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSustitutivasSublineasImpresion.DocNumeroColumn) = value
-            End Set
-        End Property
-
-        Public Property DocLinea() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableSustitutivasSublineasImpresion.DocLineaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DocLinea' in table 'SustitutivasSublineasImpresion' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSustitutivasSublineasImpresion.DocLineaColumn) = value
-            End Set
-        End Property
-
         Public Property Tipo() As Decimal
             Get
                 Try 
@@ -1337,157 +1298,21 @@ Partial Public Class DsFacturasSustitutivas
             End Set
         End Property
 
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsNombre_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.Nombre_ClienteColumn)
         End Function
 
-        Public Sub SetNombre_ClienteNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.Nombre_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDireccion_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.Direccion_ClienteColumn)
-        End Function
-
-        Public Sub SetDireccion_ClienteNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.Direccion_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCP_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.CP_ClienteColumn)
         End Function
 
-        Public Sub SetCP_ClienteNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.CP_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPoblacion_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.Poblacion_ClienteColumn)
         End Function
-
-        Public Sub SetPoblacion_ClienteNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.Poblacion_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNIF_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.NIF_ClienteColumn)
-        End Function
-
-        Public Sub SetNIF_ClienteNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.NIF_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoDocumento_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.TipoDocumento_ClienteColumn)
-        End Function
-
-        Public Sub SetTipoDocumento_ClienteNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.TipoDocumento_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoPaisResidencia_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.CodigoPaisResidencia_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigoPaisResidencia_ClienteNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.CodigoPaisResidencia_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsControlFiscalIdentificativoNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.ControlFiscalIdentificativoColumn)
-        End Function
-
-        Public Sub SetControlFiscalIdentificativoNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.ControlFiscalIdentificativoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsControlFiscalQRNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.ControlFiscalQRColumn)
-        End Function
-
-        Public Sub SetControlFiscalQRNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.ControlFiscalQRColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsControlFiscalIdentificativo1Null() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.ControlFiscalIdentificativo1Column)
-        End Function
-
-        Public Sub SetControlFiscalIdentificativo1Null()
-            Me(Me.tableFacturasSustitutivas_Cabecera.ControlFiscalIdentificativo1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsControlFiscalIdentificativo2Null() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.ControlFiscalIdentificativo2Column)
-        End Function
-
-        Public Sub SetControlFiscalIdentificativo2Null()
-            Me(Me.tableFacturasSustitutivas_Cabecera.ControlFiscalIdentificativo2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmailNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.EmailColumn)
-        End Function
-
-        Public Sub SetEmailNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.EmailColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVendedorNIFNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.VendedorNIFColumn)
-        End Function
-
-        Public Sub SetVendedorNIFNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.VendedorNIFColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_SistemaNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.Fecha_SistemaColumn)
-        End Function
-
-        Public Sub SetFecha_SistemaNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.Fecha_SistemaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_Fiscal_LargoNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Cabecera.Nombre_Fiscal_LargoColumn)
-        End Function
-
-        Public Sub SetNombre_Fiscal_LargoNull()
-            Me(Me.tableFacturasSustitutivas_Cabecera.Nombre_Fiscal_LargoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class FacturasSustitutivas_CabeceraRowChangeEvent
@@ -1815,61 +1640,9 @@ Partial Public Class DsFacturasSustitutivas
             End Set
         End Property
 
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Lineas.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableFacturasSustitutivas_Lineas.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Lineas.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableFacturasSustitutivas_Lineas.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableFacturasSustitutivas_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerie_FacturaSustituidaNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Lineas.Serie_FacturaSustituidaColumn)
-        End Function
-
-        Public Sub SetSerie_FacturaSustituidaNull()
-            Me(Me.tableFacturasSustitutivas_Lineas.Serie_FacturaSustituidaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_FacturaSustituidaNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Lineas.Numero_FacturaSustituidaColumn)
-        End Function
-
-        Public Sub SetNumero_FacturaSustituidaNull()
-            Me(Me.tableFacturasSustitutivas_Lineas.Numero_FacturaSustituidaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableFacturasSustitutivas_Lineas.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableFacturasSustitutivas_Lineas.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVendedorNIFNull() As Boolean
-            Return Me.IsNull(Me.tableFacturasSustitutivas_Lineas.VendedorNIFColumn)
-        End Function
-
-        Public Sub SetVendedorNIFNull()
-            Me(Me.tableFacturasSustitutivas_Lineas.VendedorNIFColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class FacturasSustitutivas_LineasRowChangeEvent

@@ -530,101 +530,9 @@ Partial Public Class DsFastFoods
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableDefinicionFastFood.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableDefinicionFastFood.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableDefinicionFastFood.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidades_eleccionNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Unidades_eleccionColumn)
-        End Function
-
-        Public Sub SetUnidades_eleccionNull()
-            Me(Me.tableDefinicionFastFood.Unidades_eleccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLimitar_unidadesNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Limitar_unidadesColumn)
-        End Function
-
-        Public Sub SetLimitar_unidadesNull()
-            Me(Me.tableDefinicionFastFood.Limitar_unidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRedondear_precioNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Redondear_precioColumn)
-        End Function
-
-        Public Sub SetRedondear_precioNull()
-            Me(Me.tableDefinicionFastFood.Redondear_precioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_base1Null() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Precio_base1Column)
-        End Function
-
-        Public Sub SetPrecio_base1Null()
-            Me(Me.tableDefinicionFastFood.Precio_base1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_base2Null() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Precio_base2Column)
-        End Function
-
-        Public Sub SetPrecio_base2Null()
-            Me(Me.tableDefinicionFastFood.Precio_base2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_base3Null() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Precio_base3Column)
-        End Function
-
-        Public Sub SetPrecio_base3Null()
-            Me(Me.tableDefinicionFastFood.Precio_base3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_base4Null() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Precio_base4Column)
-        End Function
-
-        Public Sub SetPrecio_base4Null()
-            Me(Me.tableDefinicionFastFood.Precio_base4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_base5Null() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Precio_base5Column)
-        End Function
-
-        Public Sub SetPrecio_base5Null()
-            Me(Me.tableDefinicionFastFood.Precio_base5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAplicarDtoDelArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.AplicarDtoDelArticuloColumn)
-        End Function
-
-        Public Sub SetAplicarDtoDelArticuloNull()
-            Me(Me.tableDefinicionFastFood.AplicarDtoDelArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_PerfilNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood.Codigo_PerfilColumn)
-        End Function
-
-        Public Sub SetCodigo_PerfilNull()
-            Me(Me.tableDefinicionFastFood.Codigo_PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DefinicionFastFoodRowChangeEvent
@@ -951,61 +859,9 @@ Partial Public Class DsFastFoods
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood_Lineas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableDefinicionFastFood_Lineas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNlineaNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood_Lineas.NlineaColumn)
-        End Function
-
-        Public Sub SetNlineaNull()
-            Me(Me.tableDefinicionFastFood_Lineas.NlineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCod_articuloNull() As Boolean
             Return Me.IsNull(Me.tableDefinicionFastFood_Lineas.Cod_articuloColumn)
         End Function
-
-        Public Sub SetCod_articuloNull()
-            Me(Me.tableDefinicionFastFood_Lineas.Cod_articuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEs_fijoNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood_Lineas.Es_fijoColumn)
-        End Function
-
-        Public Sub SetEs_fijoNull()
-            Me(Me.tableDefinicionFastFood_Lineas.Es_fijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsValor_unitarioNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood_Lineas.Valor_unitarioColumn)
-        End Function
-
-        Public Sub SetValor_unitarioNull()
-            Me(Me.tableDefinicionFastFood_Lineas.Valor_unitarioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_baseNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood_Lineas.Importe_baseColumn)
-        End Function
-
-        Public Sub SetImporte_baseNull()
-            Me(Me.tableDefinicionFastFood_Lineas.Importe_baseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_adicionalNull() As Boolean
-            Return Me.IsNull(Me.tableDefinicionFastFood_Lineas.Importe_adicionalColumn)
-        End Function
-
-        Public Sub SetImporte_adicionalNull()
-            Me(Me.tableDefinicionFastFood_Lineas.Importe_adicionalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DefinicionFastFood_LineasRowChangeEvent

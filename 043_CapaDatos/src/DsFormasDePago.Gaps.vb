@@ -556,19 +556,6 @@ Partial Public Class DsFormasDePago
             End Set
         End Property
 
-        Public Property Dias_Naturales() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFormasDePago.Dias_NaturalesColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dias_Naturales' in table 'FormasDePago' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFormasDePago.Dias_NaturalesColumn) = value
-            End Set
-        End Property
-
         Public Property Recibo_Bancario() As Boolean
             Get
                 Try 
@@ -618,19 +605,6 @@ Partial Public Class DsFormasDePago
             End Get
             Set
                 Me(Me.tableFormasDePago.FormaPago_DestinoColumn) = value
-            End Set
-        End Property
-
-        Public Property Activar_Cajon_Portamonedas() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFormasDePago.Activar_Cajon_PortamonedasColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_Cajon_Portamonedas' in table 'FormasDePago' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFormasDePago.Activar_Cajon_PortamonedasColumn) = value
             End Set
         End Property
 
@@ -751,181 +725,9 @@ Partial Public Class DsFormasDePago
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableFormasDePago.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableFormasDePago.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableFormasDePago.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_VencimientosNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Num_VencimientosColumn)
-        End Function
-
-        Public Sub SetNum_VencimientosNull()
-            Me(Me.tableFormasDePago.Num_VencimientosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDias_Hasta_Primer_VencimientoNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Dias_Hasta_Primer_VencimientoColumn)
-        End Function
-
-        Public Sub SetDias_Hasta_Primer_VencimientoNull()
-            Me(Me.tableFormasDePago.Dias_Hasta_Primer_VencimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDias_Entre_VencimientosNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Dias_Entre_VencimientosColumn)
-        End Function
-
-        Public Sub SetDias_Entre_VencimientosNull()
-            Me(Me.tableFormasDePago.Dias_Entre_VencimientosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto_Pronto_PagoNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Dto_Pronto_PagoColumn)
-        End Function
-
-        Public Sub SetDto_Pronto_PagoNull()
-            Me(Me.tableFormasDePago.Dto_Pronto_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFinanciacionNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.FinanciacionColumn)
-        End Function
-
-        Public Sub SetFinanciacionNull()
-            Me(Me.tableFormasDePago.FinanciacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDias_NaturalesNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Dias_NaturalesColumn)
-        End Function
-
-        Public Sub SetDias_NaturalesNull()
-            Me(Me.tableFormasDePago.Dias_NaturalesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRecibo_BancarioNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Recibo_BancarioColumn)
-        End Function
-
-        Public Sub SetRecibo_BancarioNull()
-            Me(Me.tableFormasDePago.Recibo_BancarioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSumar_Importe_Aviso_CajaNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Sumar_Importe_Aviso_CajaColumn)
-        End Function
-
-        Public Sub SetSumar_Importe_Aviso_CajaNull()
-            Me(Me.tableFormasDePago.Sumar_Importe_Aviso_CajaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_FPNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Tipo_FPColumn)
-        End Function
-
-        Public Sub SetTipo_FPNull()
-            Me(Me.tableFormasDePago.Tipo_FPColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFormaPago_DestinoNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.FormaPago_DestinoColumn)
-        End Function
-
-        Public Sub SetFormaPago_DestinoNull()
-            Me(Me.tableFormasDePago.FormaPago_DestinoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivar_Cajon_PortamonedasNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Activar_Cajon_PortamonedasColumn)
-        End Function
-
-        Public Sub SetActivar_Cajon_PortamonedasNull()
-            Me(Me.tableFormasDePago.Activar_Cajon_PortamonedasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPagos_No_AcumulablesNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Pagos_No_AcumulablesColumn)
-        End Function
-
-        Public Sub SetPagos_No_AcumulablesNull()
-            Me(Me.tableFormasDePago.Pagos_No_AcumulablesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmitirVencimientos_SinRecibosNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.EmitirVencimientos_SinRecibosColumn)
-        End Function
-
-        Public Sub SetEmitirVencimientos_SinRecibosNull()
-            Me(Me.tableFormasDePago.EmitirVencimientos_SinRecibosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_PasarelaNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Tipo_PasarelaColumn)
-        End Function
-
-        Public Sub SetTipo_PasarelaNull()
-            Me(Me.tableFormasDePago.Tipo_PasarelaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFP_SinCambioNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.FP_SinCambioColumn)
-        End Function
-
-        Public Sub SetFP_SinCambioNull()
-            Me(Me.tableFormasDePago.FP_SinCambioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsActivar_Divisa_GibraltarNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Activar_Divisa_GibraltarColumn)
-        End Function
-
-        Public Sub SetActivar_Divisa_GibraltarNull()
-            Me(Me.tableFormasDePago.Activar_Divisa_GibraltarColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnaLibra_x_Euros_GibraltarNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.UnaLibra_x_Euros_GibraltarColumn)
-        End Function
-
-        Public Sub SetUnaLibra_x_Euros_GibraltarNull()
-            Me(Me.tableFormasDePago.UnaLibra_x_Euros_GibraltarColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Pasarela_WebNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Tipo_Pasarela_WebColumn)
-        End Function
-
-        Public Sub SetTipo_Pasarela_WebNull()
-            Me(Me.tableFormasDePago.Tipo_Pasarela_WebColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNoAbrirCajonNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.NoAbrirCajonColumn)
-        End Function
-
-        Public Sub SetNoAbrirCajonNull()
-            Me(Me.tableFormasDePago.NoAbrirCajonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTransferencia_BancariaNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Transferencia_BancariaColumn)
-        End Function
-
-        Public Sub SetTransferencia_BancariaNull()
-            Me(Me.tableFormasDePago.Transferencia_BancariaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class FormasDePagoRowChangeEvent

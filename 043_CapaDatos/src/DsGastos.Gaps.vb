@@ -530,101 +530,17 @@ Partial Public Class DsGastos
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableGastos_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableGastos_Cabecera.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableGastos_Cabecera.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProveedor_EmpleadoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.Proveedor_EmpleadoColumn)
-        End Function
-
-        Public Sub SetProveedor_EmpleadoNull()
-            Me(Me.tableGastos_Cabecera.Proveedor_EmpleadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPersonaNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.PersonaColumn)
-        End Function
-
-        Public Sub SetPersonaNull()
-            Me(Me.tableGastos_Cabecera.PersonaColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tableGastos_Cabecera.NombreColumn)
         End Function
 
-        Public Sub SetNombreNull()
-            Me(Me.tableGastos_Cabecera.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableGastos_Cabecera.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableGastos_Cabecera.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_GastoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.Importe_GastoColumn)
-        End Function
-
-        Public Sub SetImporte_GastoNull()
-            Me(Me.tableGastos_Cabecera.Importe_GastoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_GastoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.Tipo_GastoColumn)
-        End Function
-
-        Public Sub SetTipo_GastoNull()
-            Me(Me.tableGastos_Cabecera.Tipo_GastoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOpcion_GastosNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.Opcion_GastosColumn)
-        End Function
-
-        Public Sub SetOpcion_GastosNull()
-            Me(Me.tableGastos_Cabecera.Opcion_GastosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_BaseNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.Importe_BaseColumn)
-        End Function
-
-        Public Sub SetImporte_BaseNull()
-            Me(Me.tableGastos_Cabecera.Importe_BaseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_IvaNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.Importe_IvaColumn)
-        End Function
-
-        Public Sub SetImporte_IvaNull()
-            Me(Me.tableGastos_Cabecera.Importe_IvaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_LocalNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Cabecera.Codigo_LocalColumn)
-        End Function
-
-        Public Sub SetCodigo_LocalNull()
-            Me(Me.tableGastos_Cabecera.Codigo_LocalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Gastos_CabeceraRowChangeEvent
@@ -993,19 +909,6 @@ Partial Public Class DsGastos
             End Set
         End Property
 
-        Public Property Desc_MedioPago() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableGastos_Lineas.Desc_MedioPagoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Desc_MedioPago' in table 'Gastos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableGastos_Lineas.Desc_MedioPagoColumn) = value
-            End Set
-        End Property
-
         Public Property Num_Transferencia() As Decimal
             Get
                 Try 
@@ -1071,101 +974,9 @@ Partial Public Class DsGastos
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableGastos_Lineas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableGastos_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableGastos_Lineas.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableGastos_Lineas.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableGastos_Lineas.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTransferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.TransferenciaColumn)
-        End Function
-
-        Public Sub SetTransferenciaNull()
-            Me(Me.tableGastos_Lineas.TransferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedio_De_pagoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.Medio_De_pagoColumn)
-        End Function
-
-        Public Sub SetMedio_De_pagoNull()
-            Me(Me.tableGastos_Lineas.Medio_De_pagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_MedioPagoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.Desc_MedioPagoColumn)
-        End Function
-
-        Public Sub SetDesc_MedioPagoNull()
-            Me(Me.tableGastos_Lineas.Desc_MedioPagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_TransferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.Num_TransferenciaColumn)
-        End Function
-
-        Public Sub SetNum_TransferenciaNull()
-            Me(Me.tableGastos_Lineas.Num_TransferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPagadoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.PagadoColumn)
-        End Function
-
-        Public Sub SetPagadoNull()
-            Me(Me.tableGastos_Lineas.PagadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_PagoNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.Fecha_PagoColumn)
-        End Function
-
-        Public Sub SetFecha_PagoNull()
-            Me(Me.tableGastos_Lineas.Fecha_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCuenta_BancariaNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.Cuenta_BancariaColumn)
-        End Function
-
-        Public Sub SetCuenta_BancariaNull()
-            Me(Me.tableGastos_Lineas.Cuenta_BancariaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableGastos_Lineas.ReferenciaColumn)
-        End Function
-
-        Public Sub SetReferenciaNull()
-            Me(Me.tableGastos_Lineas.ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Gastos_LineasRowChangeEvent

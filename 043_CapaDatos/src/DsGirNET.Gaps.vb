@@ -347,19 +347,6 @@ Partial Public Class DsGirNET
             End Set
         End Property
 
-        Public Property PrimerDia() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_GIR.PrimerDiaColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrimerDia' in table 'Config_GIR' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_GIR.PrimerDiaColumn) = value
-            End Set
-        End Property
-
         Public Property HoraSegundoPlano() As Date
             Get
                 Try 
@@ -385,54 +372,6 @@ Partial Public Class DsGirNET
                 Me(Me.tableConfig_GIR.EnvioSegundoPlanoColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_GIR.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUsuarioNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR.UsuarioColumn)
-        End Function
-
-        Public Sub SetUsuarioNull()
-            Me(Me.tableConfig_GIR.UsuarioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPasswordNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR.PasswordColumn)
-        End Function
-
-        Public Sub SetPasswordNull()
-            Me(Me.tableConfig_GIR.PasswordColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrimerDiaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR.PrimerDiaColumn)
-        End Function
-
-        Public Sub SetPrimerDiaNull()
-            Me(Me.tableConfig_GIR.PrimerDiaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraSegundoPlanoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR.HoraSegundoPlanoColumn)
-        End Function
-
-        Public Sub SetHoraSegundoPlanoNull()
-            Me(Me.tableConfig_GIR.HoraSegundoPlanoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEnvioSegundoPlanoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR.EnvioSegundoPlanoColumn)
-        End Function
-
-        Public Sub SetEnvioSegundoPlanoNull()
-            Me(Me.tableConfig_GIR.EnvioSegundoPlanoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_GIRRowChangeEvent
@@ -723,66 +662,9 @@ Partial Public Class DsGirNET
             End Set
         End Property
 
-        Public Property TipoVenta() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableConfig_GIR_RestauranteID_Terminales.TipoVentaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoVenta' in table 'Config_GIR_RestauranteID_Terminales' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableConfig_GIR_RestauranteID_Terminales.TipoVentaColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR_RestauranteID_Terminales.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableConfig_GIR_RestauranteID_Terminales.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR_RestauranteID_Terminales.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableConfig_GIR_RestauranteID_Terminales.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSublineaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR_RestauranteID_Terminales.SublineaColumn)
-        End Function
-
-        Public Sub SetSublineaNull()
-            Me(Me.tableConfig_GIR_RestauranteID_Terminales.SublineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoTerminalNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR_RestauranteID_Terminales.CodigoTerminalColumn)
-        End Function
-
-        Public Sub SetCodigoTerminalNull()
-            Me(Me.tableConfig_GIR_RestauranteID_Terminales.CodigoTerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableConfig_GIR_RestauranteID_Terminales.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableConfig_GIR_RestauranteID_Terminales.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoVentaNull() As Boolean
-            Return Me.IsNull(Me.tableConfig_GIR_RestauranteID_Terminales.TipoVentaColumn)
-        End Function
-
-        Public Sub SetTipoVentaNull()
-            Me(Me.tableConfig_GIR_RestauranteID_Terminales.TipoVentaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Config_GIR_RestauranteID_TerminalesRowChangeEvent

@@ -439,77 +439,9 @@ Partial Public Class DsGrupoComentarios
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableGrupoComentarios.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableGrupoComentarios.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableGrupoComentarios.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableGrupoComentarios.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_grafica1Null() As Boolean
-            Return Me.IsNull(Me.tableGrupoComentarios.Linea_grafica1Column)
-        End Function
-
-        Public Sub SetLinea_grafica1Null()
-            Me(Me.tableGrupoComentarios.Linea_grafica1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_grafica2Null() As Boolean
-            Return Me.IsNull(Me.tableGrupoComentarios.Linea_grafica2Column)
-        End Function
-
-        Public Sub SetLinea_grafica2Null()
-            Me(Me.tableGrupoComentarios.Linea_grafica2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLinea_grafica3Null() As Boolean
-            Return Me.IsNull(Me.tableGrupoComentarios.Linea_grafica3Column)
-        End Function
-
-        Public Sub SetLinea_grafica3Null()
-            Me(Me.tableGrupoComentarios.Linea_grafica3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_AbreviadaNull() As Boolean
-            Return Me.IsNull(Me.tableGrupoComentarios.Descripcion_AbreviadaColumn)
-        End Function
-
-        Public Sub SetDescripcion_AbreviadaNull()
-            Me(Me.tableGrupoComentarios.Descripcion_AbreviadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRuta_ImagenNull() As Boolean
-            Return Me.IsNull(Me.tableGrupoComentarios.Ruta_ImagenColumn)
-        End Function
-
-        Public Sub SetRuta_ImagenNull()
-            Me(Me.tableGrupoComentarios.Ruta_ImagenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_FondoNull() As Boolean
-            Return Me.IsNull(Me.tableGrupoComentarios.Color_FondoColumn)
-        End Function
-
-        Public Sub SetColor_FondoNull()
-            Me(Me.tableGrupoComentarios.Color_FondoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_LetraNull() As Boolean
-            Return Me.IsNull(Me.tableGrupoComentarios.Color_LetraColumn)
-        End Function
-
-        Public Sub SetColor_LetraNull()
-            Me(Me.tableGrupoComentarios.Color_LetraColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class GrupoComentariosRowChangeEvent

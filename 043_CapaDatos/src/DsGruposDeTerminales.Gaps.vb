@@ -296,29 +296,9 @@ Partial Public Class DsGruposDeTerminales
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableGrupos_De_Terminales_Lineas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableGrupos_De_Terminales_Lineas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableGrupos_De_Terminales_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableGrupos_De_Terminales_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableGrupos_De_Terminales_Lineas.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableGrupos_De_Terminales_Lineas.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Grupos_De_Terminales_LineasRowChangeEvent

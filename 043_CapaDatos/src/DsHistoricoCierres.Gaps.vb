@@ -360,32 +360,6 @@ Partial Public Class DsHistoricoCierres
             End Set
         End Property
 
-        Public Property FechaProceso() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoCierresAutomaticos_Lineas.FechaProcesoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FechaProceso' in table 'HistoricoCierresAutomaticos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoCierresAutomaticos_Lineas.FechaProcesoColumn) = value
-            End Set
-        End Property
-
-        Public Property HoraProceso() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoCierresAutomaticos_Lineas.HoraProcesoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'HoraProceso' in table 'HistoricoCierresAutomaticos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoCierresAutomaticos_Lineas.HoraProcesoColumn) = value
-            End Set
-        End Property
-
         Public Property Terminal() As Decimal
             Get
                 Try 
@@ -396,58 +370,6 @@ Partial Public Class DsHistoricoCierres
             End Get
             Set
                 Me(Me.tableHistoricoCierresAutomaticos_Lineas.TerminalColumn) = value
-            End Set
-        End Property
-
-        Public Property DescTerminal() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoCierresAutomaticos_Lineas.DescTerminalColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DescTerminal' in table 'HistoricoCierresAutomaticos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoCierresAutomaticos_Lineas.DescTerminalColumn) = value
-            End Set
-        End Property
-
-        Public Property FechaCaja() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoCierresAutomaticos_Lineas.FechaCajaColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FechaCaja' in table 'HistoricoCierresAutomaticos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoCierresAutomaticos_Lineas.FechaCajaColumn) = value
-            End Set
-        End Property
-
-        Public Property TurnoCaja() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoCierresAutomaticos_Lineas.TurnoCajaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TurnoCaja' in table 'HistoricoCierresAutomaticos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoCierresAutomaticos_Lineas.TurnoCajaColumn) = value
-            End Set
-        End Property
-
-        Public Property EstadoFinal() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoCierresAutomaticos_Lineas.EstadoFinalColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EstadoFinal' in table 'HistoricoCierresAutomaticos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoCierresAutomaticos_Lineas.EstadoFinalColumn) = value
             End Set
         End Property
 
@@ -464,85 +386,9 @@ Partial Public Class DsHistoricoCierres
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaProcesoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.FechaProcesoColumn)
-        End Function
-
-        Public Sub SetFechaProcesoNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.FechaProcesoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraProcesoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.HoraProcesoColumn)
-        End Function
-
-        Public Sub SetHoraProcesoNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.HoraProcesoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescTerminalNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.DescTerminalColumn)
-        End Function
-
-        Public Sub SetDescTerminalNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.DescTerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaCajaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.FechaCajaColumn)
-        End Function
-
-        Public Sub SetFechaCajaNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.FechaCajaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoCajaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.TurnoCajaColumn)
-        End Function
-
-        Public Sub SetTurnoCajaNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.TurnoCajaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEstadoFinalNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.EstadoFinalColumn)
-        End Function
-
-        Public Sub SetEstadoFinalNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.EstadoFinalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadenaErrorNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoCierresAutomaticos_Lineas.CadenaErrorColumn)
-        End Function
-
-        Public Sub SetCadenaErrorNull()
-            Me(Me.tableHistoricoCierresAutomaticos_Lineas.CadenaErrorColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class HistoricoCierresAutomaticos_LineasRowChangeEvent

@@ -693,19 +693,6 @@ Partial Public Class DsHistoricoTraspasosMesas
             End Set
         End Property
 
-        Public Property Hora_Linea() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoTraspasosMesas.Hora_LineaColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Linea' in table 'HistoricoTraspasosMesas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoTraspasosMesas.Hora_LineaColumn) = value
-            End Set
-        End Property
-
         Public Property Empleado_Traspaso() As Decimal
             Get
                 Try 
@@ -716,19 +703,6 @@ Partial Public Class DsHistoricoTraspasosMesas
             End Get
             Set
                 Me(Me.tableHistoricoTraspasosMesas.Empleado_TraspasoColumn) = value
-            End Set
-        End Property
-
-        Public Property Empleado_Linea() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoTraspasosMesas.Empleado_LineaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado_Linea' in table 'HistoricoTraspasosMesas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoTraspasosMesas.Empleado_LineaColumn) = value
             End Set
         End Property
 
@@ -823,19 +797,6 @@ Partial Public Class DsHistoricoTraspasosMesas
             End Set
         End Property
 
-        Public Property Anulada_Handy() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistoricoTraspasosMesas.Anulada_HandyColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Anulada_Handy' in table 'HistoricoTraspasosMesas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistoricoTraspasosMesas.Anulada_HandyColumn) = value
-            End Set
-        End Property
-
         Public Property Mesa_Destino() As Decimal
             Get
                 Try 
@@ -853,209 +814,17 @@ Partial Public Class DsHistoricoTraspasosMesas
             Return Me.IsNull(Me.tableHistoricoTraspasosMesas.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableHistoricoTraspasosMesas.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableHistoricoTraspasosMesas.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableHistoricoTraspasosMesas.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableHistoricoTraspasosMesas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableHistoricoTraspasosMesas.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_TraspasoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Tipo_TraspasoColumn)
-        End Function
-
-        Public Sub SetTipo_TraspasoNull()
-            Me(Me.tableHistoricoTraspasosMesas.Tipo_TraspasoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_ComandaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Tipo_ComandaColumn)
-        End Function
-
-        Public Sub SetTipo_ComandaNull()
-            Me(Me.tableHistoricoTraspasosMesas.Tipo_ComandaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableHistoricoTraspasosMesas.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableHistoricoTraspasosMesas.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableHistoricoTraspasosMesas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableHistoricoTraspasosMesas.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableHistoricoTraspasosMesas.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableHistoricoTraspasosMesas.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSuplementoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.SuplementoColumn)
-        End Function
-
-        Public Sub SetSuplementoNull()
-            Me(Me.tableHistoricoTraspasosMesas.SuplementoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto1_ImporteNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Dto1_ImporteColumn)
-        End Function
-
-        Public Sub SetDto1_ImporteNull()
-            Me(Me.tableHistoricoTraspasosMesas.Dto1_ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Total_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_LineaNull()
-            Me(Me.tableHistoricoTraspasosMesas.Total_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_TraspasoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Hora_TraspasoColumn)
-        End Function
-
-        Public Sub SetHora_TraspasoNull()
-            Me(Me.tableHistoricoTraspasosMesas.Hora_TraspasoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Hora_LineaColumn)
-        End Function
-
-        Public Sub SetHora_LineaNull()
-            Me(Me.tableHistoricoTraspasosMesas.Hora_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_TraspasoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Empleado_TraspasoColumn)
-        End Function
-
-        Public Sub SetEmpleado_TraspasoNull()
-            Me(Me.tableHistoricoTraspasosMesas.Empleado_TraspasoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Empleado_LineaColumn)
-        End Function
-
-        Public Sub SetEmpleado_LineaNull()
-            Me(Me.tableHistoricoTraspasosMesas.Empleado_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableHistoricoTraspasosMesas.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMesaNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.MesaColumn)
-        End Function
-
-        Public Sub SetMesaNull()
-            Me(Me.tableHistoricoTraspasosMesas.MesaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_Ticket_AparcadoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Numero_Ticket_AparcadoColumn)
-        End Function
-
-        Public Sub SetNumero_Ticket_AparcadoNull()
-            Me(Me.tableHistoricoTraspasosMesas.Numero_Ticket_AparcadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTabureteNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.TabureteColumn)
-        End Function
-
-        Public Sub SetTabureteNull()
-            Me(Me.tableHistoricoTraspasosMesas.TabureteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEnviada_Imp_AuxNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Enviada_Imp_AuxColumn)
-        End Function
-
-        Public Sub SetEnviada_Imp_AuxNull()
-            Me(Me.tableHistoricoTraspasosMesas.Enviada_Imp_AuxColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComprobante_EmitidoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Comprobante_EmitidoColumn)
-        End Function
-
-        Public Sub SetComprobante_EmitidoNull()
-            Me(Me.tableHistoricoTraspasosMesas.Comprobante_EmitidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCreada_HandyNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Creada_HandyColumn)
-        End Function
-
-        Public Sub SetCreada_HandyNull()
-            Me(Me.tableHistoricoTraspasosMesas.Creada_HandyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnulada_HandyNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Anulada_HandyColumn)
-        End Function
-
-        Public Sub SetAnulada_HandyNull()
-            Me(Me.tableHistoricoTraspasosMesas.Anulada_HandyColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMesa_DestinoNull() As Boolean
-            Return Me.IsNull(Me.tableHistoricoTraspasosMesas.Mesa_DestinoColumn)
-        End Function
-
-        Public Sub SetMesa_DestinoNull()
-            Me(Me.tableHistoricoTraspasosMesas.Mesa_DestinoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class HistoricoTraspasosMesasRowChangeEvent

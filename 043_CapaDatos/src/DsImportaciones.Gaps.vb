@@ -508,19 +508,6 @@ Partial Public Class DsImportaciones
             End Set
         End Property
 
-        Public Property SobreFamilias() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDTImport.SobreFamiliasColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreFamilias' in table 'DTImport' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDTImport.SobreFamiliasColumn) = value
-            End Set
-        End Property
-
         Public Property FicheroFamilias() As String
             Get
                 Try 
@@ -531,19 +518,6 @@ Partial Public Class DsImportaciones
             End Get
             Set
                 Me(Me.tableDTImport.FicheroFamiliasColumn) = value
-            End Set
-        End Property
-
-        Public Property SobreSubfamilias() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDTImport.SobreSubfamiliasColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreSubfamilias' in table 'DTImport' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDTImport.SobreSubfamiliasColumn) = value
             End Set
         End Property
 
@@ -560,19 +534,6 @@ Partial Public Class DsImportaciones
             End Set
         End Property
 
-        Public Property SobreDepartamentos() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDTImport.SobreDepartamentosColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreDepartamentos' in table 'DTImport' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDTImport.SobreDepartamentosColumn) = value
-            End Set
-        End Property
-
         Public Property FicheroDepartamentos() As String
             Get
                 Try 
@@ -583,19 +544,6 @@ Partial Public Class DsImportaciones
             End Get
             Set
                 Me(Me.tableDTImport.FicheroDepartamentosColumn) = value
-            End Set
-        End Property
-
-        Public Property SobreAlternativos() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDTImport.SobreAlternativosColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreAlternativos' in table 'DTImport' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDTImport.SobreAlternativosColumn) = value
             End Set
         End Property
 
@@ -1054,19 +1002,6 @@ Partial Public Class DsImportaciones
             End Set
         End Property
 
-        Public Property SobrePoblaciones() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDTImport.SobrePoblacionesColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobrePoblaciones' in table 'DTImport' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDTImport.SobrePoblacionesColumn) = value
-            End Set
-        End Property
-
         Public Property FicheroPoblaciones() As String
             Get
                 Try 
@@ -1288,19 +1223,6 @@ Partial Public Class DsImportaciones
             End Set
         End Property
 
-        Public Property SobreZonas() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableDTImport.SobreZonasColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreZonas' in table 'DTImport' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableDTImport.SobreZonasColumn) = value
-            End Set
-        End Property
-
         Public Property FicheroZonas() As String
             Get
                 Try 
@@ -1365,30 +1287,6 @@ Partial Public Class DsImportaciones
                 Me(Me.tableDTImport.CallesZonaCrearColumn) = value
             End Set
         End Property
-
-        Public Function IsArtArticuloTPVNull() As Boolean
-            Return Me.IsNull(Me.tableDTImport.ArtArticuloTPVColumn)
-        End Function
-
-        Public Sub SetArtArticuloTPVNull()
-            Me(Me.tableDTImport.ArtArticuloTPVColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsArtPrecioModifNull() As Boolean
-            Return Me.IsNull(Me.tableDTImport.ArtPrecioModifColumn)
-        End Function
-
-        Public Sub SetArtPrecioModifNull()
-            Me(Me.tableDTImport.ArtPrecioModifColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsArtVendibleNull() As Boolean
-            Return Me.IsNull(Me.tableDTImport.ArtVendibleColumn)
-        End Function
-
-        Public Sub SetArtVendibleNull()
-            Me(Me.tableDTImport.ArtVendibleColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DTImportRowChangeEvent

@@ -304,19 +304,6 @@ Partial Public Class DsJalsavelnda
             Me.tableJalsavelnda_Mensajes = CType(Me.Table,Jalsavelnda_MensajesDataTable)
         End Sub
 
-        Public Property Codigo_Terminal() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableJalsavelnda_Mensajes.Codigo_TerminalColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Terminal' in table 'Jalsavelnda_Mensajes' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableJalsavelnda_Mensajes.Codigo_TerminalColumn) = value
-            End Set
-        End Property
-
         Public Property Tipo() As Integer
             Get
                 Try 
@@ -394,62 +381,6 @@ Partial Public Class DsJalsavelnda
                 Me(Me.tableJalsavelnda_Mensajes.MensajeColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigo_TerminalNull() As Boolean
-            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.Codigo_TerminalColumn)
-        End Function
-
-        Public Sub SetCodigo_TerminalNull()
-            Me(Me.tableJalsavelnda_Mensajes.Codigo_TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableJalsavelnda_Mensajes.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableJalsavelnda_Mensajes.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMesaNull() As Boolean
-            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.MesaColumn)
-        End Function
-
-        Public Sub SetMesaNull()
-            Me(Me.tableJalsavelnda_Mensajes.MesaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaHoraNull() As Boolean
-            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.FechaHoraColumn)
-        End Function
-
-        Public Sub SetFechaHoraNull()
-            Me(Me.tableJalsavelnda_Mensajes.FechaHoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLeidoNull() As Boolean
-            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.LeidoColumn)
-        End Function
-
-        Public Sub SetLeidoNull()
-            Me(Me.tableJalsavelnda_Mensajes.LeidoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMensajeNull() As Boolean
-            Return Me.IsNull(Me.tableJalsavelnda_Mensajes.MensajeColumn)
-        End Function
-
-        Public Sub SetMensajeNull()
-            Me(Me.tableJalsavelnda_Mensajes.MensajeColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Jalsavelnda_MensajesRowChangeEvent

@@ -433,32 +433,6 @@ Partial Public Class DsLibretaEncargos
             End Set
         End Property
 
-        Public Property Fecha_Encargo() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Cabecera.Fecha_EncargoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Encargo' in table 'LibretaEncargos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Cabecera.Fecha_EncargoColumn) = value
-            End Set
-        End Property
-
-        Public Property Fecha_Creacion() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Cabecera.Fecha_CreacionColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Creacion' in table 'LibretaEncargos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Cabecera.Fecha_CreacionColumn) = value
-            End Set
-        End Property
-
         Public Property Codigo_Cliente() As Decimal
             Get
                 Try 
@@ -498,19 +472,6 @@ Partial Public Class DsLibretaEncargos
             End Set
         End Property
 
-        Public Property Entrega_A_Cuenta() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Cabecera.Entrega_A_CuentaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Entrega_A_Cuenta' in table 'LibretaEncargos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Cabecera.Entrega_A_CuentaColumn) = value
-            End Set
-        End Property
-
         Public Property Pendiente() As Decimal
             Get
                 Try 
@@ -521,32 +482,6 @@ Partial Public Class DsLibretaEncargos
             End Get
             Set
                 Me(Me.tableLibretaEncargos_Cabecera.PendienteColumn) = value
-            End Set
-        End Property
-
-        Public Property Pedir_A_Central() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Cabecera.Pedir_A_CentralColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pedir_A_Central' in table 'LibretaEncargos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Cabecera.Pedir_A_CentralColumn) = value
-            End Set
-        End Property
-
-        Public Property Pedido_A_Central() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Cabecera.Pedido_A_CentralColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pedido_A_Central' in table 'LibretaEncargos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Cabecera.Pedido_A_CentralColumn) = value
             End Set
         End Property
 
@@ -563,32 +498,6 @@ Partial Public Class DsLibretaEncargos
             End Set
         End Property
 
-        Public Property Hora_Encargo() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Cabecera.Hora_EncargoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Encargo' in table 'LibretaEncargos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Cabecera.Hora_EncargoColumn) = value
-            End Set
-        End Property
-
-        Public Property Telefono_Cliente() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Cabecera.Telefono_ClienteColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono_Cliente' in table 'LibretaEncargos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Cabecera.Telefono_ClienteColumn) = value
-            End Set
-        End Property
-
         Public Property Observaciones() As String
             Get
                 Try 
@@ -602,125 +511,9 @@ Partial Public Class DsLibretaEncargos
             End Set
         End Property
 
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableLibretaEncargos_Cabecera.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableLibretaEncargos_Cabecera.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_EncargoNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Fecha_EncargoColumn)
-        End Function
-
-        Public Sub SetFecha_EncargoNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Fecha_EncargoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_CreacionNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Fecha_CreacionColumn)
-        End Function
-
-        Public Sub SetFecha_CreacionNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Fecha_CreacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombre_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Nombre_ClienteColumn)
         End Function
-
-        Public Sub SetNombre_ClienteNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Nombre_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableLibretaEncargos_Cabecera.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEntrega_A_CuentaNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Entrega_A_CuentaColumn)
-        End Function
-
-        Public Sub SetEntrega_A_CuentaNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Entrega_A_CuentaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPendienteNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.PendienteColumn)
-        End Function
-
-        Public Sub SetPendienteNull()
-            Me(Me.tableLibretaEncargos_Cabecera.PendienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPedir_A_CentralNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Pedir_A_CentralColumn)
-        End Function
-
-        Public Sub SetPedir_A_CentralNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Pedir_A_CentralColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPedido_A_CentralNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Pedido_A_CentralColumn)
-        End Function
-
-        Public Sub SetPedido_A_CentralNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Pedido_A_CentralColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Numero_DocumentoColumn)
-        End Function
-
-        Public Sub SetNumero_DocumentoNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Numero_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHora_EncargoNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Hora_EncargoColumn)
-        End Function
-
-        Public Sub SetHora_EncargoNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Hora_EncargoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.Telefono_ClienteColumn)
-        End Function
-
-        Public Sub SetTelefono_ClienteNull()
-            Me(Me.tableLibretaEncargos_Cabecera.Telefono_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsObservacionesNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Cabecera.ObservacionesColumn)
-        End Function
-
-        Public Sub SetObservacionesNull()
-            Me(Me.tableLibretaEncargos_Cabecera.ObservacionesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class LibretaEncargos_CabeceraRowChangeEvent
@@ -1146,250 +939,13 @@ Partial Public Class DsLibretaEncargos
             End Set
         End Property
 
-        Public Property Codigo_Comentario1() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario1Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Comentario1' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario1Column) = value
-            End Set
-        End Property
-
-        Public Property Comentario1() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Comentario1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario1' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Comentario1Column) = value
-            End Set
-        End Property
-
-        Public Property Uds_Comentario1() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario1Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds_Comentario1' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario1Column) = value
-            End Set
-        End Property
-
-        Public Property Codigo_Comentario2() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario2Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Comentario2' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario2Column) = value
-            End Set
-        End Property
-
-        Public Property Comentario2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Comentario2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario2' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Comentario2Column) = value
-            End Set
-        End Property
-
-        Public Property Uds_Comentario2() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario2Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds_Comentario2' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario2Column) = value
-            End Set
-        End Property
-
-        Public Property Codigo_Comentario3() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario3Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Comentario3' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario3Column) = value
-            End Set
-        End Property
-
-        Public Property Comentario3() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Comentario3Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario3' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Comentario3Column) = value
-            End Set
-        End Property
-
-        Public Property Uds_Comentario3() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario3Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds_Comentario3' in table 'LibretaEncargos_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario3Column) = value
-            End Set
-        End Property
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableLibretaEncargos_Lineas.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableLibretaEncargos_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableLibretaEncargos_Lineas.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableLibretaEncargos_Lineas.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableLibretaEncargos_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableLibretaEncargos_Lineas.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableLibretaEncargos_Lineas.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableLibretaEncargos_Lineas.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ProporcionNull() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Numero_ProporcionColumn)
-        End Function
-
-        Public Sub SetNumero_ProporcionNull()
-            Me(Me.tableLibretaEncargos_Lineas.Numero_ProporcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_Comentario1Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Codigo_Comentario1Column)
-        End Function
-
-        Public Sub SetCodigo_Comentario1Null()
-            Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComentario1Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Comentario1Column)
-        End Function
-
-        Public Sub SetComentario1Null()
-            Me(Me.tableLibretaEncargos_Lineas.Comentario1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUds_Comentario1Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Uds_Comentario1Column)
-        End Function
-
-        Public Sub SetUds_Comentario1Null()
-            Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_Comentario2Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Codigo_Comentario2Column)
-        End Function
-
-        Public Sub SetCodigo_Comentario2Null()
-            Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComentario2Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Comentario2Column)
-        End Function
-
-        Public Sub SetComentario2Null()
-            Me(Me.tableLibretaEncargos_Lineas.Comentario2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUds_Comentario2Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Uds_Comentario2Column)
-        End Function
-
-        Public Sub SetUds_Comentario2Null()
-            Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_Comentario3Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Codigo_Comentario3Column)
-        End Function
-
-        Public Sub SetCodigo_Comentario3Null()
-            Me(Me.tableLibretaEncargos_Lineas.Codigo_Comentario3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComentario3Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Comentario3Column)
-        End Function
-
-        Public Sub SetComentario3Null()
-            Me(Me.tableLibretaEncargos_Lineas.Comentario3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUds_Comentario3Null() As Boolean
-            Return Me.IsNull(Me.tableLibretaEncargos_Lineas.Uds_Comentario3Column)
-        End Function
-
-        Public Sub SetUds_Comentario3Null()
-            Me(Me.tableLibretaEncargos_Lineas.Uds_Comentario3Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class LibretaEncargos_LineasRowChangeEvent

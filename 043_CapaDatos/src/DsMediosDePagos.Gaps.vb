@@ -463,85 +463,9 @@ Partial Public Class DsMediosDePagos
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableMediosDePagos.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableMediosDePagos.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableMediosDePagos.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCuenta_ContableNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.Cuenta_ContableColumn)
-        End Function
-
-        Public Sub SetCuenta_ContableNull()
-            Me(Me.tableMediosDePagos.Cuenta_ContableColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_OrdenanteNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.Nombre_OrdenanteColumn)
-        End Function
-
-        Public Sub SetNombre_OrdenanteNull()
-            Me(Me.tableMediosDePagos.Nombre_OrdenanteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNif_OrdenanteNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.Nif_OrdenanteColumn)
-        End Function
-
-        Public Sub SetNif_OrdenanteNull()
-            Me(Me.tableMediosDePagos.Nif_OrdenanteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCta_BancariaNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.Cta_BancariaColumn)
-        End Function
-
-        Public Sub SetCta_BancariaNull()
-            Me(Me.tableMediosDePagos.Cta_BancariaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSufijoNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.SufijoColumn)
-        End Function
-
-        Public Sub SetSufijoNull()
-            Me(Me.tableMediosDePagos.SufijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBICNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.BICColumn)
-        End Function
-
-        Public Sub SetBICNull()
-            Me(Me.tableMediosDePagos.BICColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCuenta_IBANNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.Cuenta_IBANColumn)
-        End Function
-
-        Public Sub SetCuenta_IBANNull()
-            Me(Me.tableMediosDePagos.Cuenta_IBANColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPersona_Juridica_FisicaNull() As Boolean
-            Return Me.IsNull(Me.tableMediosDePagos.Persona_Juridica_FisicaColumn)
-        End Function
-
-        Public Sub SetPersona_Juridica_FisicaNull()
-            Me(Me.tableMediosDePagos.Persona_Juridica_FisicaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class MediosDePagosRowChangeEvent

@@ -487,93 +487,13 @@ Partial Public Class DsModistas
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableModistas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tableModistas.NombreColumn)
         End Function
 
-        Public Sub SetNombreNull()
-            Me(Me.tableModistas.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDireccionNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.DireccionColumn)
-        End Function
-
-        Public Sub SetDireccionNull()
-            Me(Me.tableModistas.DireccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_PostalNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.Codigo_PostalColumn)
-        End Function
-
-        Public Sub SetCodigo_PostalNull()
-            Me(Me.tableModistas.Codigo_PostalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPoblacionNull() As Boolean
             Return Me.IsNull(Me.tableModistas.PoblacionColumn)
         End Function
-
-        Public Sub SetPoblacionNull()
-            Me(Me.tableModistas.PoblacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProvinciaNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.ProvinciaColumn)
-        End Function
-
-        Public Sub SetProvinciaNull()
-            Me(Me.tableModistas.ProvinciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTel_FijoNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.Tel_FijoColumn)
-        End Function
-
-        Public Sub SetTel_FijoNull()
-            Me(Me.tableModistas.Tel_FijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTel_MovilNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.Tel_MovilColumn)
-        End Function
-
-        Public Sub SetTel_MovilNull()
-            Me(Me.tableModistas.Tel_MovilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNIFNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.NIFColumn)
-        End Function
-
-        Public Sub SetNIFNull()
-            Me(Me.tableModistas.NIFColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsE_MailNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.E_MailColumn)
-        End Function
-
-        Public Sub SetE_MailNull()
-            Me(Me.tableModistas.E_MailColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsObservacionesNull() As Boolean
-            Return Me.IsNull(Me.tableModistas.ObservacionesColumn)
-        End Function
-
-        Public Sub SetObservacionesNull()
-            Me(Me.tableModistas.ObservacionesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ModistasRowChangeEvent

@@ -3972,14 +3972,6 @@ Partial Public Class DsParamGenerales
                 Me(Me.tableParamGenerales.NIF_EmisorPorDefectoColumn) = value
             End Set
         End Property
-
-        Public Function IsActivar_Demo_SyleNexNull() As Boolean
-            Return Me.IsNull(Me.tableParamGenerales.Activar_Demo_SyleNexColumn)
-        End Function
-
-        Public Sub SetActivar_Demo_SyleNexNull()
-            Me(Me.tableParamGenerales.Activar_Demo_SyleNexColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ParamGeneralesRowChangeEvent

@@ -701,27 +701,6 @@ Partial Public Class DsParametrosHandyTPV
                 Me(Me.tableGruposTrabajo.Utilizar_FormasDePago_DelTpvColumn) = value
             End Set
         End Property
-
-        Public Property Permitir_Cobrar() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableGruposTrabajo.Permitir_CobrarColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Permitir_Cobrar' in table 'GruposTrabajo' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableGruposTrabajo.Permitir_CobrarColumn) = value
-            End Set
-        End Property
-
-        Public Function IsNo_Permitir_Cambio_Empleado_Por_OperacionNull() As Boolean
-            Return Me.IsNull(Me.tableGruposTrabajo.No_Permitir_Cambio_Empleado_Por_OperacionColumn)
-        End Function
-
-        Public Sub SetNo_Permitir_Cambio_Empleado_Por_OperacionNull()
-            Me(Me.tableGruposTrabajo.No_Permitir_Cambio_Empleado_Por_OperacionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class GruposTrabajoRowChangeEvent
@@ -952,37 +931,9 @@ Partial Public Class DsParametrosHandyTPV
             End Set
         End Property
 
-        Public Function IsidLineaNull() As Boolean
-            Return Me.IsNull(Me.tableListaConUnidades.idLineaColumn)
-        End Function
-
-        Public Sub SetidLineaNull()
-            Me(Me.tableListaConUnidades.idLineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodPLUNull() As Boolean
-            Return Me.IsNull(Me.tableListaConUnidades.CodPLUColumn)
-        End Function
-
-        Public Sub SetCodPLUNull()
-            Me(Me.tableListaConUnidades.CodPLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableListaConUnidades.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableListaConUnidades.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableListaConUnidades.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableListaConUnidades.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ListaConUnidadesRowChangeEvent
@@ -1674,53 +1625,9 @@ Partial Public Class DsParametrosHandyTPV
             End Set
         End Property
 
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tablePlatosMenuDelPerfil.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tablePlatosMenuDelPerfil.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tablePlatosMenuDelPerfil.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tablePlatosMenuDelPerfil.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tablePlatosMenuDelPerfil.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tablePlatosMenuDelPerfil.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIndexGrupoNull() As Boolean
-            Return Me.IsNull(Me.tablePlatosMenuDelPerfil.IndexGrupoColumn)
-        End Function
-
-        Public Sub SetIndexGrupoNull()
-            Me(Me.tablePlatosMenuDelPerfil.IndexGrupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodPLUNull() As Boolean
-            Return Me.IsNull(Me.tablePlatosMenuDelPerfil.CodPLUColumn)
-        End Function
-
-        Public Sub SetCodPLUNull()
-            Me(Me.tablePlatosMenuDelPerfil.CodPLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tablePlatosMenuDelPerfil.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tablePlatosMenuDelPerfil.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class PlatosMenuDelPerfilRowChangeEvent

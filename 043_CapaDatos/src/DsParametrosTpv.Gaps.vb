@@ -3627,84 +3627,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property zPrecio_Base1_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.zPrecio_Base1_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base1_Fastfood' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.zPrecio_Base1_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zPrecio_Base2_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.zPrecio_Base2_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base2_Fastfood' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.zPrecio_Base2_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zPrecio_Base3_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.zPrecio_Base3_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base3_Fastfood' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.zPrecio_Base3_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zPrecio_Base4_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.zPrecio_Base4_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base4_Fastfood' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.zPrecio_Base4_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zPrecio_Base5_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.zPrecio_Base5_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base5_Fastfood' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.zPrecio_Base5_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zRedondear_Precio_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.zRedondear_Precio_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zRedondear_Precio_Fastfood' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.zRedondear_Precio_FastfoodColumn) = value
-            End Set
-        End Property
-
         Public Property Descripcion_Combinado() As String
             Get
                 Try 
@@ -4108,19 +4030,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property Apto_Menores() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.Apto_MenoresColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Apto_Menores' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.Apto_MenoresColumn) = value
-            End Set
-        End Property
-
         Public Property Entrada() As Boolean
             Get
                 Try 
@@ -4157,19 +4066,6 @@ Partial Public Class DsParametrosTpv
             End Get
             Set
                 Me(Me.tableTpv_Articulos.Tipo_Precio_ConsumicionColumn) = value
-            End Set
-        End Property
-
-        Public Property Entrada_Adulto_Menor() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.Entrada_Adulto_MenorColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Entrada_Adulto_Menor' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.Entrada_Adulto_MenorColumn) = value
             End Set
         End Property
 
@@ -4235,45 +4131,6 @@ Partial Public Class DsParametrosTpv
             End Get
             Set
                 Me(Me.tableTpv_Articulos.Disenyo_ConsumicionesColumn) = value
-            End Set
-        End Property
-
-        Public Property Comentario_Entrada1() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.Comentario_Entrada1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario_Entrada1' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.Comentario_Entrada1Column) = value
-            End Set
-        End Property
-
-        Public Property Comentario_Entrada2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.Comentario_Entrada2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario_Entrada2' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.Comentario_Entrada2Column) = value
-            End Set
-        End Property
-
-        Public Property Comentario_Entrada3() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.Comentario_Entrada3Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario_Entrada3' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.Comentario_Entrada3Column) = value
             End Set
         End Property
 
@@ -4404,19 +4261,6 @@ Partial Public Class DsParametrosTpv
             End Get
             Set
                 Me(Me.tableTpv_Articulos.Aplicar_Precio_PorTycColumn) = value
-            End Set
-        End Property
-
-        Public Property ConRebajas() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.ConRebajasColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ConRebajas' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.ConRebajasColumn) = value
             End Set
         End Property
 
@@ -4823,19 +4667,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property Pack_PrecioFijo_SumarPrecio() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.Pack_PrecioFijo_SumarPrecioColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pack_PrecioFijo_SumarPrecio' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.Pack_PrecioFijo_SumarPrecioColumn) = value
-            End Set
-        End Property
-
         Public Property CodigoAsocPerfilSuplementos() As Decimal
             Get
                 Try 
@@ -5070,32 +4901,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property AplicarDtosDelArticuloEn_Fastfood1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_Fastfood1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AplicarDtosDelArticuloEn_Fastfood1' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_Fastfood1Column) = value
-            End Set
-        End Property
-
-        Public Property AplicarDtosDelArticuloEn_Tratamientos1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_Tratamientos1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AplicarDtosDelArticuloEn_Tratamientos1' in table 'Tpv_Articulos' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_Tratamientos1Column) = value
-            End Set
-        End Property
-
         Public Property Oferta2_TipoPrecio_Primeras() As Decimal
             Get
                 Try 
@@ -5147,78 +4952,6 @@ Partial Public Class DsParametrosTpv
                 Me(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_TratamientosColumn) = value
             End Set
         End Property
-
-        Public Function IszPrecio_Base1_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.zPrecio_Base1_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base1_FastfoodNull()
-            Me(Me.tableTpv_Articulos.zPrecio_Base1_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base2_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.zPrecio_Base2_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base2_FastfoodNull()
-            Me(Me.tableTpv_Articulos.zPrecio_Base2_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base3_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.zPrecio_Base3_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base3_FastfoodNull()
-            Me(Me.tableTpv_Articulos.zPrecio_Base3_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base4_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.zPrecio_Base4_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base4_FastfoodNull()
-            Me(Me.tableTpv_Articulos.zPrecio_Base4_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base5_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.zPrecio_Base5_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base5_FastfoodNull()
-            Me(Me.tableTpv_Articulos.zPrecio_Base5_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszRedondear_Precio_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.zRedondear_Precio_FastfoodColumn)
-        End Function
-
-        Public Sub SetzRedondear_Precio_FastfoodNull()
-            Me(Me.tableTpv_Articulos.zRedondear_Precio_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPack_PrecioFijo_SumarPrecioNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.Pack_PrecioFijo_SumarPrecioColumn)
-        End Function
-
-        Public Sub SetPack_PrecioFijo_SumarPrecioNull()
-            Me(Me.tableTpv_Articulos.Pack_PrecioFijo_SumarPrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAplicarDtosDelArticuloEn_Fastfood1Null() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_Fastfood1Column)
-        End Function
-
-        Public Sub SetAplicarDtosDelArticuloEn_Fastfood1Null()
-            Me(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_Fastfood1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAplicarDtosDelArticuloEn_Tratamientos1Null() As Boolean
-            Return Me.IsNull(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_Tratamientos1Column)
-        End Function
-
-        Public Sub SetAplicarDtosDelArticuloEn_Tratamientos1Null()
-            Me(Me.tableTpv_Articulos.AplicarDtosDelArticuloEn_Tratamientos1Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Tpv_ArticulosRowChangeEvent
@@ -5478,45 +5211,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property TicketFactura() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableFormasDePago.TicketFacturaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TicketFactura' in table 'FormasDePago' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFormasDePago.TicketFacturaColumn) = value
-            End Set
-        End Property
-
-        Public Property OrdenEnPantalla() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableFormasDePago.OrdenEnPantallaColumn),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'OrdenEnPantalla' in table 'FormasDePago' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFormasDePago.OrdenEnPantallaColumn) = value
-            End Set
-        End Property
-
-        Public Property NumeroEnTerminal() As Short
-            Get
-                Try 
-                    Return CType(Me(Me.tableFormasDePago.NumeroEnTerminalColumn),Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumeroEnTerminal' in table 'FormasDePago' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFormasDePago.NumeroEnTerminalColumn) = value
-            End Set
-        End Property
-
         Public Property Sumar_Importe_Aviso_Caja() As Boolean
             Get
                 Try 
@@ -5566,19 +5260,6 @@ Partial Public Class DsParametrosTpv
             End Get
             Set
                 Me(Me.tableFormasDePago.FormaPago_DestinoColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_FP_Destino() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableFormasDePago.Tipo_FP_DestinoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_FP_Destino' in table 'FormasDePago' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableFormasDePago.Tipo_FP_DestinoColumn) = value
             End Set
         End Property
 
@@ -5685,22 +5366,6 @@ Partial Public Class DsParametrosTpv
                 Me(Me.tableFormasDePago.NoAbrirCajonColumn) = value
             End Set
         End Property
-
-        Public Function IsOrdenEnPantallaNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.OrdenEnPantallaColumn)
-        End Function
-
-        Public Sub SetOrdenEnPantallaNull()
-            Me(Me.tableFormasDePago.OrdenEnPantallaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_FP_DestinoNull() As Boolean
-            Return Me.IsNull(Me.tableFormasDePago.Tipo_FP_DestinoColumn)
-        End Function
-
-        Public Sub SetTipo_FP_DestinoNull()
-            Me(Me.tableFormasDePago.Tipo_FP_DestinoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class FormasDePagoRowChangeEvent
@@ -7235,19 +6900,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property Sistema_Accesos() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Sistema_AccesosColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sistema_Accesos' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Sistema_AccesosColumn) = value
-            End Set
-        End Property
-
         Public Property Pago_Directo() As Decimal
             Get
                 Try 
@@ -8041,19 +7693,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property Diseno_Ticket_Regalo_Tda() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Diseno_Ticket_Regalo_TdaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Diseno_Ticket_Regalo_Tda' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Diseno_Ticket_Regalo_TdaColumn) = value
-            End Set
-        End Property
-
         Public Property Nombre_Precio1() As String
             Get
                 Try 
@@ -8262,214 +7901,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property Diseno_Entradas() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Diseno_EntradasColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Diseno_Entradas' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Diseno_EntradasColumn) = value
-            End Set
-        End Property
-
-        Public Property Diseno_Consumiciones() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Diseno_ConsumicionesColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Diseno_Consumiciones' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Diseno_ConsumicionesColumn) = value
-            End Set
-        End Property
-
-        Public Property Lunes_HoraIni_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Lunes_HoraIni_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Lunes_HoraIni_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Lunes_HoraIni_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Lunes_HoraFin_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Lunes_HoraFin_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Lunes_HoraFin_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Lunes_HoraFin_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Martes_HoraIni_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Martes_HoraIni_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Martes_HoraIni_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Martes_HoraIni_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Martes_HoraFin_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Martes_HoraFin_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Martes_HoraFin_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Martes_HoraFin_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Miercoles_HoraIni_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Miercoles_HoraIni_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Miercoles_HoraIni_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Miercoles_HoraIni_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Miercoles_HoraFin_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Miercoles_HoraFin_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Miercoles_HoraFin_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Miercoles_HoraFin_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Jueves_HoraIni_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Jueves_HoraIni_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Jueves_HoraIni_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Jueves_HoraIni_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Jueves_HoraFin_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Jueves_HoraFin_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Jueves_HoraFin_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Jueves_HoraFin_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Viernes_HoraIni_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Viernes_HoraIni_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Viernes_HoraIni_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Viernes_HoraIni_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Viernes_HoraFin_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Viernes_HoraFin_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Viernes_HoraFin_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Viernes_HoraFin_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Sabado_HoraIni_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Sabado_HoraIni_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sabado_HoraIni_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Sabado_HoraIni_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Sabado_HoraFin_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Sabado_HoraFin_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sabado_HoraFin_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Sabado_HoraFin_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Domingo_HoraIni_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Domingo_HoraIni_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Domingo_HoraIni_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Domingo_HoraIni_NoMenoresColumn) = value
-            End Set
-        End Property
-
-        Public Property Domingo_HoraFin_NoMenores() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Domingo_HoraFin_NoMenoresColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Domingo_HoraFin_NoMenores' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Domingo_HoraFin_NoMenoresColumn) = value
-            End Set
-        End Property
-
         Public Property Serie_Albaranes() As String
             Get
                 Try 
@@ -8480,84 +7911,6 @@ Partial Public Class DsParametrosTpv
             End Get
             Set
                 Me(Me.tableParametrosDelTerminal.Serie_AlbaranesColumn) = value
-            End Set
-        End Property
-
-        Public Property Iva_Incluido_Albaranes_Gestion() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Iva_Incluido_Albaranes_GestionColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Iva_Incluido_Albaranes_Gestion' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Iva_Incluido_Albaranes_GestionColumn) = value
-            End Set
-        End Property
-
-        Public Property IvaArticulo_IvaCliente_Albaranes_Gestion() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.IvaArticulo_IvaCliente_Albaranes_GestionColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaArticulo_IvaCliente_Albaranes_Gestion' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.IvaArticulo_IvaCliente_Albaranes_GestionColumn) = value
-            End Set
-        End Property
-
-        Public Property Num_Copias_Facturas_Gestion() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Num_Copias_Facturas_GestionColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Copias_Facturas_Gestion' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Num_Copias_Facturas_GestionColumn) = value
-            End Set
-        End Property
-
-        Public Property Diseno_Albaranes_Gestion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Diseno_Albaranes_GestionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Diseno_Albaranes_Gestion' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Diseno_Albaranes_GestionColumn) = value
-            End Set
-        End Property
-
-        Public Property Diseno_Albaranes_NoValorados_Gestion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Diseno_Albaranes_NoValorados_GestionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Diseno_Albaranes_NoValorados_Gestion' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Diseno_Albaranes_NoValorados_GestionColumn) = value
-            End Set
-        End Property
-
-        Public Property Diseno_Facturas_Gestion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Diseno_Facturas_GestionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Diseno_Facturas_Gestion' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Diseno_Facturas_GestionColumn) = value
             End Set
         End Property
 
@@ -8662,19 +8015,6 @@ Partial Public Class DsParametrosTpv
             End Get
             Set
                 Me(Me.tableParametrosDelTerminal.Codigo_Plantilla_ComColumn) = value
-            End Set
-        End Property
-
-        Public Property Tipo_Iva_Albaranes_Gestion() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Tipo_Iva_Albaranes_GestionColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Iva_Albaranes_Gestion' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Tipo_Iva_Albaranes_GestionColumn) = value
             End Set
         End Property
 
@@ -9120,32 +8460,6 @@ Partial Public Class DsParametrosTpv
             End Set
         End Property
 
-        Public Property Nombre_Almacen_Salida() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Nombre_Almacen_SalidaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Almacen_Salida' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Nombre_Almacen_SalidaColumn) = value
-            End Set
-        End Property
-
-        Public Property Nombre_Almacen_Salida_Externas() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableParametrosDelTerminal.Nombre_Almacen_Salida_ExternasColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_Almacen_Salida_Externas' in table 'ParametrosDelTerminal' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableParametrosDelTerminal.Nombre_Almacen_Salida_ExternasColumn) = value
-            End Set
-        End Property
-
         Public Property ImpAux_TipoRecepcionAvisosMonitor() As Integer
             Get
                 Try 
@@ -9301,102 +8615,6 @@ Partial Public Class DsParametrosTpv
                 Me(Me.tableParametrosDelTerminal.Diseno_PresupuestosTpvColumn) = value
             End Set
         End Property
-
-        Public Function IsNumero_Identificacion_LocalNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Numero_Identificacion_LocalColumn)
-        End Function
-
-        Public Sub SetNumero_Identificacion_LocalNull()
-            Me(Me.tableParametrosDelTerminal.Numero_Identificacion_LocalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIva_Incluido_Albaranes_GestionNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Iva_Incluido_Albaranes_GestionColumn)
-        End Function
-
-        Public Sub SetIva_Incluido_Albaranes_GestionNull()
-            Me(Me.tableParametrosDelTerminal.Iva_Incluido_Albaranes_GestionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIvaArticulo_IvaCliente_Albaranes_GestionNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.IvaArticulo_IvaCliente_Albaranes_GestionColumn)
-        End Function
-
-        Public Sub SetIvaArticulo_IvaCliente_Albaranes_GestionNull()
-            Me(Me.tableParametrosDelTerminal.IvaArticulo_IvaCliente_Albaranes_GestionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_Copias_Facturas_GestionNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Num_Copias_Facturas_GestionColumn)
-        End Function
-
-        Public Sub SetNum_Copias_Facturas_GestionNull()
-            Me(Me.tableParametrosDelTerminal.Num_Copias_Facturas_GestionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDiseno_Albaranes_GestionNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Diseno_Albaranes_GestionColumn)
-        End Function
-
-        Public Sub SetDiseno_Albaranes_GestionNull()
-            Me(Me.tableParametrosDelTerminal.Diseno_Albaranes_GestionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDiseno_Albaranes_NoValorados_GestionNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Diseno_Albaranes_NoValorados_GestionColumn)
-        End Function
-
-        Public Sub SetDiseno_Albaranes_NoValorados_GestionNull()
-            Me(Me.tableParametrosDelTerminal.Diseno_Albaranes_NoValorados_GestionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDiseno_Facturas_GestionNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Diseno_Facturas_GestionColumn)
-        End Function
-
-        Public Sub SetDiseno_Facturas_GestionNull()
-            Me(Me.tableParametrosDelTerminal.Diseno_Facturas_GestionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Iva_Albaranes_GestionNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Tipo_Iva_Albaranes_GestionColumn)
-        End Function
-
-        Public Sub SetTipo_Iva_Albaranes_GestionNull()
-            Me(Me.tableParametrosDelTerminal.Tipo_Iva_Albaranes_GestionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_Almacen_SalidaNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Nombre_Almacen_SalidaColumn)
-        End Function
-
-        Public Sub SetNombre_Almacen_SalidaNull()
-            Me(Me.tableParametrosDelTerminal.Nombre_Almacen_SalidaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_Almacen_Salida_ExternasNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Nombre_Almacen_Salida_ExternasColumn)
-        End Function
-
-        Public Sub SetNombre_Almacen_Salida_ExternasNull()
-            Me(Me.tableParametrosDelTerminal.Nombre_Almacen_Salida_ExternasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImpAux_PresupuestosTpvNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.ImpAux_PresupuestosTpvColumn)
-        End Function
-
-        Public Sub SetImpAux_PresupuestosTpvNull()
-            Me(Me.tableParametrosDelTerminal.ImpAux_PresupuestosTpvColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDiseno_PresupuestosTpvNull() As Boolean
-            Return Me.IsNull(Me.tableParametrosDelTerminal.Diseno_PresupuestosTpvColumn)
-        End Function
-
-        Public Sub SetDiseno_PresupuestosTpvNull()
-            Me(Me.tableParametrosDelTerminal.Diseno_PresupuestosTpvColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ParametrosDelTerminalRowChangeEvent

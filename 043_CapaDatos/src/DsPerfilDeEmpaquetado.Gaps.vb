@@ -621,71 +621,6 @@ Partial Public Class DsPerfilDeEmpaquetado
             End Set
         End Property
 
-        Public Property Respuesta1() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.Respuesta1Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Respuesta1' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.Respuesta1Column) = value
-            End Set
-        End Property
-
-        Public Property Respuesta2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.Respuesta2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Respuesta2' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.Respuesta2Column) = value
-            End Set
-        End Property
-
-        Public Property Respuesta3() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.Respuesta3Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Respuesta3' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.Respuesta3Column) = value
-            End Set
-        End Property
-
-        Public Property Respuesta4() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.Respuesta4Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Respuesta4' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.Respuesta4Column) = value
-            End Set
-        End Property
-
-        Public Property Respuesta5() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.Respuesta5Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Respuesta5' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.Respuesta5Column) = value
-            End Set
-        End Property
-
         Public Property Pregunta1() As String
             Get
                 Try 
@@ -777,19 +712,6 @@ Partial Public Class DsPerfilDeEmpaquetado
             End Set
         End Property
 
-        Public Property Precio_Kilo() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.Precio_KiloColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Precio_Kilo' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.Precio_KiloColumn) = value
-            End Set
-        End Property
-
         Public Property Peso() As Decimal
             Get
                 Try 
@@ -826,123 +748,6 @@ Partial Public Class DsPerfilDeEmpaquetado
             End Get
             Set
                 Me(Me.tableEmpaquetado.CadenaEtiColumn) = value
-            End Set
-        End Property
-
-        Public Property CadenaEti2() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.CadenaEti2Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CadenaEti2' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.CadenaEti2Column) = value
-            End Set
-        End Property
-
-        Public Property CadenaEti3() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.CadenaEti3Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CadenaEti3' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.CadenaEti3Column) = value
-            End Set
-        End Property
-
-        Public Property CadenaEti4() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.CadenaEti4Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CadenaEti4' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.CadenaEti4Column) = value
-            End Set
-        End Property
-
-        Public Property CadenaEti5() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.CadenaEti5Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CadenaEti5' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.CadenaEti5Column) = value
-            End Set
-        End Property
-
-        Public Property CadenaEti6() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.CadenaEti6Column),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CadenaEti6' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.CadenaEti6Column) = value
-            End Set
-        End Property
-
-        Public Property TipoEnvase() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.TipoEnvaseColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoEnvase' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.TipoEnvaseColumn) = value
-            End Set
-        End Property
-
-        Public Property PropUdSup() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.PropUdSupColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PropUdSup' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.PropUdSupColumn) = value
-            End Set
-        End Property
-
-        Public Property PrecioUdSup() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.PrecioUdSupColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioUdSup' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.PrecioUdSupColumn) = value
-            End Set
-        End Property
-
-        Public Property Num_Transaccion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableEmpaquetado.Num_TransaccionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Transaccion' in table 'Empaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableEmpaquetado.Num_TransaccionColumn) = value
             End Set
         End Property
 
@@ -984,294 +789,6 @@ Partial Public Class DsPerfilDeEmpaquetado
                 Me(Me.tableEmpaquetado.NumeroEtiquetasColumn) = value
             End Set
         End Property
-
-        Public Function IsFecha_CaducidadNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Fecha_CaducidadColumn)
-        End Function
-
-        Public Sub SetFecha_CaducidadNull()
-            Me(Me.tableEmpaquetado.Fecha_CaducidadColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCaducidadNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.CaducidadColumn)
-        End Function
-
-        Public Sub SetCaducidadNull()
-            Me(Me.tableEmpaquetado.CaducidadColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_Consumo_PrefNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Fecha_Consumo_PrefColumn)
-        End Function
-
-        Public Sub SetFecha_Consumo_PrefNull()
-            Me(Me.tableEmpaquetado.Fecha_Consumo_PrefColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsConsumo_PrefNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Consumo_PrefColumn)
-        End Function
-
-        Public Sub SetConsumo_PrefNull()
-            Me(Me.tableEmpaquetado.Consumo_PrefColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_EnvasadoNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Fecha_EnvasadoColumn)
-        End Function
-
-        Public Sub SetFecha_EnvasadoNull()
-            Me(Me.tableEmpaquetado.Fecha_EnvasadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_ProduccionNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Fecha_ProduccionColumn)
-        End Function
-
-        Public Sub SetFecha_ProduccionNull()
-            Me(Me.tableEmpaquetado.Fecha_ProduccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLugar_DespieceNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Lugar_DespieceColumn)
-        End Function
-
-        Public Sub SetLugar_DespieceNull()
-            Me(Me.tableEmpaquetado.Lugar_DespieceColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRutaNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.RutaColumn)
-        End Function
-
-        Public Sub SetRutaNull()
-            Me(Me.tableEmpaquetado.RutaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLoteNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.LoteColumn)
-        End Function
-
-        Public Sub SetLoteNull()
-            Me(Me.tableEmpaquetado.LoteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRespuesta1Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Respuesta1Column)
-        End Function
-
-        Public Sub SetRespuesta1Null()
-            Me(Me.tableEmpaquetado.Respuesta1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRespuesta2Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Respuesta2Column)
-        End Function
-
-        Public Sub SetRespuesta2Null()
-            Me(Me.tableEmpaquetado.Respuesta2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRespuesta3Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Respuesta3Column)
-        End Function
-
-        Public Sub SetRespuesta3Null()
-            Me(Me.tableEmpaquetado.Respuesta3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRespuesta4Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Respuesta4Column)
-        End Function
-
-        Public Sub SetRespuesta4Null()
-            Me(Me.tableEmpaquetado.Respuesta4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRespuesta5Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Respuesta5Column)
-        End Function
-
-        Public Sub SetRespuesta5Null()
-            Me(Me.tableEmpaquetado.Respuesta5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPregunta1Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Pregunta1Column)
-        End Function
-
-        Public Sub SetPregunta1Null()
-            Me(Me.tableEmpaquetado.Pregunta1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPregunta2Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Pregunta2Column)
-        End Function
-
-        Public Sub SetPregunta2Null()
-            Me(Me.tableEmpaquetado.Pregunta2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPregunta3Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Pregunta3Column)
-        End Function
-
-        Public Sub SetPregunta3Null()
-            Me(Me.tableEmpaquetado.Pregunta3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPregunta4Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Pregunta4Column)
-        End Function
-
-        Public Sub SetPregunta4Null()
-            Me(Me.tableEmpaquetado.Pregunta4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPregunta5Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Pregunta5Column)
-        End Function
-
-        Public Sub SetPregunta5Null()
-            Me(Me.tableEmpaquetado.Pregunta5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Codigo_ArticuloColumn)
-        End Function
-
-        Public Sub SetCodigo_ArticuloNull()
-            Me(Me.tableEmpaquetado.Codigo_ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_ArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Descripcion_ArticuloColumn)
-        End Function
-
-        Public Sub SetDescripcion_ArticuloNull()
-            Me(Me.tableEmpaquetado.Descripcion_ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_KiloNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Precio_KiloColumn)
-        End Function
-
-        Public Sub SetPrecio_KiloNull()
-            Me(Me.tableEmpaquetado.Precio_KiloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPesoNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.PesoColumn)
-        End Function
-
-        Public Sub SetPesoNull()
-            Me(Me.tableEmpaquetado.PesoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_TotalNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Precio_TotalColumn)
-        End Function
-
-        Public Sub SetPrecio_TotalNull()
-            Me(Me.tableEmpaquetado.Precio_TotalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadenaEtiNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.CadenaEtiColumn)
-        End Function
-
-        Public Sub SetCadenaEtiNull()
-            Me(Me.tableEmpaquetado.CadenaEtiColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadenaEti2Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.CadenaEti2Column)
-        End Function
-
-        Public Sub SetCadenaEti2Null()
-            Me(Me.tableEmpaquetado.CadenaEti2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadenaEti3Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.CadenaEti3Column)
-        End Function
-
-        Public Sub SetCadenaEti3Null()
-            Me(Me.tableEmpaquetado.CadenaEti3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadenaEti4Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.CadenaEti4Column)
-        End Function
-
-        Public Sub SetCadenaEti4Null()
-            Me(Me.tableEmpaquetado.CadenaEti4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadenaEti5Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.CadenaEti5Column)
-        End Function
-
-        Public Sub SetCadenaEti5Null()
-            Me(Me.tableEmpaquetado.CadenaEti5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCadenaEti6Null() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.CadenaEti6Column)
-        End Function
-
-        Public Sub SetCadenaEti6Null()
-            Me(Me.tableEmpaquetado.CadenaEti6Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoEnvaseNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.TipoEnvaseColumn)
-        End Function
-
-        Public Sub SetTipoEnvaseNull()
-            Me(Me.tableEmpaquetado.TipoEnvaseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPropUdSupNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.PropUdSupColumn)
-        End Function
-
-        Public Sub SetPropUdSupNull()
-            Me(Me.tableEmpaquetado.PropUdSupColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecioUdSupNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.PrecioUdSupColumn)
-        End Function
-
-        Public Sub SetPrecioUdSupNull()
-            Me(Me.tableEmpaquetado.PrecioUdSupColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaraNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.TaraColumn)
-        End Function
-
-        Public Sub SetTaraNull()
-            Me(Me.tableEmpaquetado.TaraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_BarrasNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.Codigo_BarrasColumn)
-        End Function
-
-        Public Sub SetCodigo_BarrasNull()
-            Me(Me.tableEmpaquetado.Codigo_BarrasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroEtiquetasNull() As Boolean
-            Return Me.IsNull(Me.tableEmpaquetado.NumeroEtiquetasColumn)
-        End Function
-
-        Public Sub SetNumeroEtiquetasNull()
-            Me(Me.tableEmpaquetado.NumeroEtiquetasColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class EmpaquetadoRowChangeEvent
@@ -1898,19 +1415,6 @@ Partial Public Class DsPerfilDeEmpaquetado
                 Me(Me.tablePerfil_DeEmpaquetado.EAN_13Column) = value
             End Set
         End Property
-
-        Public Property UsarImporteUnitarioEnTotal() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tablePerfil_DeEmpaquetado.UsarImporteUnitarioEnTotalColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'UsarImporteUnitarioEnTotal' in table 'Perfil_DeEmpaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePerfil_DeEmpaquetado.UsarImporteUnitarioEnTotalColumn) = value
-            End Set
-        End Property
     End Class
 
     Public Class Perfil_DeEmpaquetadoRowChangeEvent
@@ -2211,19 +1715,6 @@ Partial Public Class DsPerfilDeEmpaquetado
             Me.tableHistorico_BalanzasEmpaquetado = CType(Me.Table,Historico_BalanzasEmpaquetadoDataTable)
         End Sub
 
-        Public Property Num_Movimiento() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistorico_BalanzasEmpaquetado.Num_MovimientoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Movimiento' in table 'Historico_BalanzasEmpaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistorico_BalanzasEmpaquetado.Num_MovimientoColumn) = value
-            End Set
-        End Property
-
         Public Property Terminal() As Decimal
             Get
                 Try 
@@ -2276,19 +1767,6 @@ Partial Public Class DsPerfilDeEmpaquetado
             End Set
         End Property
 
-        Public Property Desc_Articulo() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistorico_BalanzasEmpaquetado.Desc_ArticuloColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Desc_Articulo' in table 'Historico_BalanzasEmpaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistorico_BalanzasEmpaquetado.Desc_ArticuloColumn) = value
-            End Set
-        End Property
-
         Public Property Peso() As Decimal
             Get
                 Try 
@@ -2299,19 +1777,6 @@ Partial Public Class DsPerfilDeEmpaquetado
             End Get
             Set
                 Me(Me.tableHistorico_BalanzasEmpaquetado.PesoColumn) = value
-            End Set
-        End Property
-
-        Public Property Precio_Kilo() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistorico_BalanzasEmpaquetado.Precio_KiloColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Precio_Kilo' in table 'Historico_BalanzasEmpaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistorico_BalanzasEmpaquetado.Precio_KiloColumn) = value
             End Set
         End Property
 
@@ -2341,32 +1806,6 @@ Partial Public Class DsPerfilDeEmpaquetado
             End Set
         End Property
 
-        Public Property Num_Transaccion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistorico_BalanzasEmpaquetado.Num_TransaccionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Transaccion' in table 'Historico_BalanzasEmpaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistorico_BalanzasEmpaquetado.Num_TransaccionColumn) = value
-            End Set
-        End Property
-
-        Public Property Empaquetado_Autoventa() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableHistorico_BalanzasEmpaquetado.Empaquetado_AutoventaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empaquetado_Autoventa' in table 'Historico_BalanzasEmpaquetado' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableHistorico_BalanzasEmpaquetado.Empaquetado_AutoventaColumn) = value
-            End Set
-        End Property
-
         Public Property NumeroEtiquetas() As Integer
             Get
                 Try 
@@ -2380,109 +1819,13 @@ Partial Public Class DsPerfilDeEmpaquetado
             End Set
         End Property
 
-        Public Function IsNum_MovimientoNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.Num_MovimientoColumn)
-        End Function
-
-        Public Sub SetNum_MovimientoNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.Num_MovimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.HoraColumn)
-        End Function
-
-        Public Sub SetHoraNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.HoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.Codigo_ArticuloColumn)
-        End Function
-
-        Public Sub SetCodigo_ArticuloNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.Codigo_ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_ArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.Desc_ArticuloColumn)
-        End Function
-
-        Public Sub SetDesc_ArticuloNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.Desc_ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPesoNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.PesoColumn)
-        End Function
-
-        Public Sub SetPesoNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.PesoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio_KiloNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.Precio_KiloColumn)
-        End Function
-
-        Public Sub SetPrecio_KiloNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.Precio_KiloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_TotalNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.Importe_TotalColumn)
-        End Function
-
-        Public Sub SetImporte_TotalNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.Importe_TotalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTaraNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.TaraColumn)
-        End Function
-
-        Public Sub SetTaraNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.TaraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_TransaccionNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.Num_TransaccionColumn)
-        End Function
-
-        Public Sub SetNum_TransaccionNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.Num_TransaccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpaquetado_AutoventaNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.Empaquetado_AutoventaColumn)
-        End Function
-
-        Public Sub SetEmpaquetado_AutoventaNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.Empaquetado_AutoventaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroEtiquetasNull() As Boolean
-            Return Me.IsNull(Me.tableHistorico_BalanzasEmpaquetado.NumeroEtiquetasColumn)
-        End Function
-
-        Public Sub SetNumeroEtiquetasNull()
-            Me(Me.tableHistorico_BalanzasEmpaquetado.NumeroEtiquetasColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Historico_BalanzasEmpaquetadoRowChangeEvent

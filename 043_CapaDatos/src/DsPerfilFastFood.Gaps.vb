@@ -392,61 +392,9 @@ Partial Public Class DsPerfilFastFood
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_FastFood_Lineas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tablePerfil_FastFood_Lineas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_FastFood_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tablePerfil_FastFood_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCod_articuloNull() As Boolean
             Return Me.IsNull(Me.tablePerfil_FastFood_Lineas.Cod_articuloColumn)
         End Function
-
-        Public Sub SetCod_articuloNull()
-            Me(Me.tablePerfil_FastFood_Lineas.Cod_articuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEs_fijoNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_FastFood_Lineas.Es_fijoColumn)
-        End Function
-
-        Public Sub SetEs_fijoNull()
-            Me(Me.tablePerfil_FastFood_Lineas.Es_fijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsValor_unitarioNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_FastFood_Lineas.Valor_unitarioColumn)
-        End Function
-
-        Public Sub SetValor_unitarioNull()
-            Me(Me.tablePerfil_FastFood_Lineas.Valor_unitarioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_baseNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_FastFood_Lineas.Importe_baseColumn)
-        End Function
-
-        Public Sub SetImporte_baseNull()
-            Me(Me.tablePerfil_FastFood_Lineas.Importe_baseColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_adicionalNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_FastFood_Lineas.Importe_adicionalColumn)
-        End Function
-
-        Public Sub SetImporte_adicionalNull()
-            Me(Me.tablePerfil_FastFood_Lineas.Importe_adicionalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Perfil_FastFood_LineasRowChangeEvent

@@ -331,58 +331,9 @@ Partial Public Class DsPerfilListados
             End Set
         End Property
 
-        Public Property ID_Listado() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tablePerfil_Listados_Lineas.ID_ListadoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID_Listado' in table 'Perfil_Listados_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePerfil_Listados_Lineas.ID_ListadoColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_Listados_Lineas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tablePerfil_Listados_Lineas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_Listados_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tablePerfil_Listados_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTituloNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_Listados_Lineas.TituloColumn)
-        End Function
-
-        Public Sub SetTituloNull()
-            Me(Me.tablePerfil_Listados_Lineas.TituloColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tablePerfil_Listados_Lineas.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tablePerfil_Listados_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsID_ListadoNull() As Boolean
-            Return Me.IsNull(Me.tablePerfil_Listados_Lineas.ID_ListadoColumn)
-        End Function
-
-        Public Sub SetID_ListadoNull()
-            Me(Me.tablePerfil_Listados_Lineas.ID_ListadoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Perfil_Listados_LineasRowChangeEvent

@@ -4846,61 +4846,13 @@ Partial Public Class DsPerfilesArticulos
             End Set
         End Property
 
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentosAsociados_Perfiles.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tableDepartamentosAsociados_Perfiles.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaDeparNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentosAsociados_Perfiles.LineaDeparColumn)
-        End Function
-
-        Public Sub SetLineaDeparNull()
-            Me(Me.tableDepartamentosAsociados_Perfiles.LineaDeparColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentosAsociados_Perfiles.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDepartamentosAsociados_Perfiles.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPosicionNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentosAsociados_Perfiles.PosicionColumn)
         End Function
 
-        Public Sub SetPosicionNull()
-            Me(Me.tableDepartamentosAsociados_Perfiles.PosicionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDepartamentoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentosAsociados_Perfiles.DepartamentoColumn)
-        End Function
-
-        Public Sub SetDepartamentoNull()
-            Me(Me.tableDepartamentosAsociados_Perfiles.DepartamentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSubDepartamentoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentosAsociados_Perfiles.SubDepartamentoColumn)
-        End Function
-
-        Public Sub SetSubDepartamentoNull()
-            Me(Me.tableDepartamentosAsociados_Perfiles.SubDepartamentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentosAsociados_Perfiles.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableDepartamentosAsociados_Perfiles.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class DepartamentosAsociados_PerfilesRowChangeEvent

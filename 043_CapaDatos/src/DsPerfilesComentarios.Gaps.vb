@@ -368,53 +368,13 @@ Partial Public Class DsPerfilesComentarios
             End Set
         End Property
 
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tablePerfilesDesgloseComentarios.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tablePerfilesDesgloseComentarios.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tablePerfilesDesgloseComentarios.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tablePerfilesDesgloseComentarios.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsGrupoNull() As Boolean
-            Return Me.IsNull(Me.tablePerfilesDesgloseComentarios.GrupoColumn)
-        End Function
-
-        Public Sub SetGrupoNull()
-            Me(Me.tablePerfilesDesgloseComentarios.GrupoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComentarioNull() As Boolean
-            Return Me.IsNull(Me.tablePerfilesDesgloseComentarios.ComentarioColumn)
-        End Function
-
-        Public Sub SetComentarioNull()
-            Me(Me.tablePerfilesDesgloseComentarios.ComentarioColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tablePerfilesDesgloseComentarios.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tablePerfilesDesgloseComentarios.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPosicionNull() As Boolean
             Return Me.IsNull(Me.tablePerfilesDesgloseComentarios.PosicionColumn)
         End Function
-
-        Public Sub SetPosicionNull()
-            Me(Me.tablePerfilesDesgloseComentarios.PosicionColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class PerfilesDesgloseComentariosRowChangeEvent

@@ -3781,84 +3781,6 @@ Partial Public Class DsPerfilesTpv
             End Set
         End Property
 
-        Public Property zPrecio_Base1_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base1_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base1_Fastfood' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base1_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zPrecio_Base2_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base2_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base2_Fastfood' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base2_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zPrecio_Base3_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base3_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base3_Fastfood' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base3_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zPrecio_Base4_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base4_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base4_Fastfood' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base4_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zPrecio_Base5_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base5_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zPrecio_Base5_Fastfood' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base5_FastfoodColumn) = value
-            End Set
-        End Property
-
-        Public Property zRedondear_Precio_Fastfood() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.zRedondear_Precio_FastfoodColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'zRedondear_Precio_Fastfood' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.zRedondear_Precio_FastfoodColumn) = value
-            End Set
-        End Property
-
         Public Property Articulo_Dos_Por_Uno() As Boolean
             Get
                 Try 
@@ -4249,19 +4171,6 @@ Partial Public Class DsPerfilesTpv
             End Set
         End Property
 
-        Public Property Visible_EnTpv() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.Visible_EnTpvColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Visible_EnTpv' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.Visible_EnTpvColumn) = value
-            End Set
-        End Property
-
         Public Property Aplicar_Precio_PorTyc() As Boolean
             Get
                 Try 
@@ -4272,19 +4181,6 @@ Partial Public Class DsPerfilesTpv
             End Get
             Set
                 Me(Me.tableTpv_ArticulosPerfil.Aplicar_Precio_PorTycColumn) = value
-            End Set
-        End Property
-
-        Public Property ConRebajas() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.ConRebajasColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ConRebajas' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.ConRebajasColumn) = value
             End Set
         End Property
 
@@ -4600,32 +4496,6 @@ Partial Public Class DsPerfilesTpv
             End Set
         End Property
 
-        Public Property Tamanyo_Plus_Sub() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.Tamanyo_Plus_SubColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tamanyo_Plus_Sub' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.Tamanyo_Plus_SubColumn) = value
-            End Set
-        End Property
-
-        Public Property Pack_PrecioFijo_SumarPrecio() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.Pack_PrecioFijo_SumarPrecioColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pack_PrecioFijo_SumarPrecio' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.Pack_PrecioFijo_SumarPrecioColumn) = value
-            End Set
-        End Property
-
         Public Property CodigoAsocPack() As Decimal
             Get
                 Try 
@@ -4782,32 +4652,6 @@ Partial Public Class DsPerfilesTpv
             End Set
         End Property
 
-        Public Property AplicarDtosDelArticuloEn_Fastfood1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_Fastfood1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AplicarDtosDelArticuloEn_Fastfood1' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_Fastfood1Column) = value
-            End Set
-        End Property
-
-        Public Property AplicarDtosDelArticuloEn_Tratamientos1() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_Tratamientos1Column),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AplicarDtosDelArticuloEn_Tratamientos1' in table 'Tpv_ArticulosPerfil' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_Tratamientos1Column) = value
-            End Set
-        End Property
-
         Public Property Oferta2_TipoPrecio_Primeras() As Decimal
             Get
                 Try 
@@ -4859,126 +4703,6 @@ Partial Public Class DsPerfilesTpv
                 Me(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_TratamientosColumn) = value
             End Set
         End Property
-
-        Public Function IsNivel_ImpresionNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.Nivel_ImpresionColumn)
-        End Function
-
-        Public Sub SetNivel_ImpresionNull()
-            Me(Me.tableTpv_ArticulosPerfil.Nivel_ImpresionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Agrupacion_GeneralNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.Tipo_Agrupacion_GeneralColumn)
-        End Function
-
-        Public Sub SetTipo_Agrupacion_GeneralNull()
-            Me(Me.tableTpv_ArticulosPerfil.Tipo_Agrupacion_GeneralColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNivel_Impresion_SubNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.Nivel_Impresion_SubColumn)
-        End Function
-
-        Public Sub SetNivel_Impresion_SubNull()
-            Me(Me.tableTpv_ArticulosPerfil.Nivel_Impresion_SubColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Agrupacion_General_SubNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.Tipo_Agrupacion_General_SubColumn)
-        End Function
-
-        Public Sub SetTipo_Agrupacion_General_SubNull()
-            Me(Me.tableTpv_ArticulosPerfil.Tipo_Agrupacion_General_SubColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base1_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.zPrecio_Base1_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base1_FastfoodNull()
-            Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base1_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base2_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.zPrecio_Base2_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base2_FastfoodNull()
-            Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base2_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base3_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.zPrecio_Base3_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base3_FastfoodNull()
-            Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base3_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base4_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.zPrecio_Base4_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base4_FastfoodNull()
-            Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base4_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszPrecio_Base5_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.zPrecio_Base5_FastfoodColumn)
-        End Function
-
-        Public Sub SetzPrecio_Base5_FastfoodNull()
-            Me(Me.tableTpv_ArticulosPerfil.zPrecio_Base5_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IszRedondear_Precio_FastfoodNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.zRedondear_Precio_FastfoodColumn)
-        End Function
-
-        Public Sub SetzRedondear_Precio_FastfoodNull()
-            Me(Me.tableTpv_ArticulosPerfil.zRedondear_Precio_FastfoodColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTamanyo_PlusNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.Tamanyo_PlusColumn)
-        End Function
-
-        Public Sub SetTamanyo_PlusNull()
-            Me(Me.tableTpv_ArticulosPerfil.Tamanyo_PlusColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTamanyo_Plus_SubNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.Tamanyo_Plus_SubColumn)
-        End Function
-
-        Public Sub SetTamanyo_Plus_SubNull()
-            Me(Me.tableTpv_ArticulosPerfil.Tamanyo_Plus_SubColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPack_PrecioFijo_SumarPrecioNull() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.Pack_PrecioFijo_SumarPrecioColumn)
-        End Function
-
-        Public Sub SetPack_PrecioFijo_SumarPrecioNull()
-            Me(Me.tableTpv_ArticulosPerfil.Pack_PrecioFijo_SumarPrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAplicarDtosDelArticuloEn_Fastfood1Null() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_Fastfood1Column)
-        End Function
-
-        Public Sub SetAplicarDtosDelArticuloEn_Fastfood1Null()
-            Me(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_Fastfood1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAplicarDtosDelArticuloEn_Tratamientos1Null() As Boolean
-            Return Me.IsNull(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_Tratamientos1Column)
-        End Function
-
-        Public Sub SetAplicarDtosDelArticuloEn_Tratamientos1Null()
-            Me(Me.tableTpv_ArticulosPerfil.AplicarDtosDelArticuloEn_Tratamientos1Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Tpv_ArticulosPerfilRowChangeEvent
@@ -5902,133 +5626,13 @@ Partial Public Class DsPerfilesTpv
             End Set
         End Property
 
-        Public Function IsPerfilNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.PerfilColumn)
-        End Function
-
-        Public Sub SetPerfilNull()
-            Me(Me.tableDepartamentos_Perfiles.PerfilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableDepartamentos_Perfiles.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPosicionNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos_Perfiles.PosicionColumn)
         End Function
 
-        Public Sub SetPosicionNull()
-            Me(Me.tableDepartamentos_Perfiles.PosicionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCod_DepartamentoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Cod_DepartamentoColumn)
-        End Function
-
-        Public Sub SetCod_DepartamentoNull()
-            Me(Me.tableDepartamentos_Perfiles.Cod_DepartamentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableDepartamentos_Perfiles.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableDepartamentos_Perfiles.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescripcion_AbreviadaNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Descripcion_AbreviadaColumn)
-        End Function
-
-        Public Sub SetDescripcion_AbreviadaNull()
-            Me(Me.tableDepartamentos_Perfiles.Descripcion_AbreviadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRuta_GraficoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Ruta_GraficoColumn)
-        End Function
-
-        Public Sub SetRuta_GraficoNull()
-            Me(Me.tableDepartamentos_Perfiles.Ruta_GraficoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin1Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Desc_Grafico_Lin1Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin1Null()
-            Me(Me.tableDepartamentos_Perfiles.Desc_Grafico_Lin1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin2Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Desc_Grafico_Lin2Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin2Null()
-            Me(Me.tableDepartamentos_Perfiles.Desc_Grafico_Lin2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Grafico_Lin3Null() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Desc_Grafico_Lin3Column)
-        End Function
-
-        Public Sub SetDesc_Grafico_Lin3Null()
-            Me(Me.tableDepartamentos_Perfiles.Desc_Grafico_Lin3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNivel_ImpresionNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Nivel_ImpresionColumn)
-        End Function
-
-        Public Sub SetNivel_ImpresionNull()
-            Me(Me.tableDepartamentos_Perfiles.Nivel_ImpresionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Agrupacion_GeneralNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Tipo_Agrupacion_GeneralColumn)
-        End Function
-
-        Public Sub SetTipo_Agrupacion_GeneralNull()
-            Me(Me.tableDepartamentos_Perfiles.Tipo_Agrupacion_GeneralColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_FondoNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Color_FondoColumn)
-        End Function
-
-        Public Sub SetColor_FondoNull()
-            Me(Me.tableDepartamentos_Perfiles.Color_FondoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsColor_LetraNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Color_LetraColumn)
-        End Function
-
-        Public Sub SetColor_LetraNull()
-            Me(Me.tableDepartamentos_Perfiles.Color_LetraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCon_SubdepartamentosNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Con_SubdepartamentosColumn)
-        End Function
-
-        Public Sub SetCon_SubdepartamentosNull()
-            Me(Me.tableDepartamentos_Perfiles.Con_SubdepartamentosColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTamanyo_PlusNull() As Boolean
-            Return Me.IsNull(Me.tableDepartamentos_Perfiles.Tamanyo_PlusColumn)
-        End Function
-
-        Public Sub SetTamanyo_PlusNull()
-            Me(Me.tableDepartamentos_Perfiles.Tamanyo_PlusColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Departamentos_PerfilesRowChangeEvent

@@ -415,69 +415,9 @@ Partial Public Class DsPlantillas_TyC
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_TyC_Cabecera.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tablePlantilla_TyC_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tablePlantilla_TyC_Cabecera.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tablePlantilla_TyC_Cabecera.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_Definicion1Null() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_TyC_Cabecera.Nombre_Definicion1Column)
-        End Function
-
-        Public Sub SetNombre_Definicion1Null()
-            Me(Me.tablePlantilla_TyC_Cabecera.Nombre_Definicion1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDefinicion1_ActivadaNull() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_TyC_Cabecera.Definicion1_ActivadaColumn)
-        End Function
-
-        Public Sub SetDefinicion1_ActivadaNull()
-            Me(Me.tablePlantilla_TyC_Cabecera.Definicion1_ActivadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_Definicion2Null() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_TyC_Cabecera.Nombre_Definicion2Column)
-        End Function
-
-        Public Sub SetNombre_Definicion2Null()
-            Me(Me.tablePlantilla_TyC_Cabecera.Nombre_Definicion2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDefinicion2_ActivadaNull() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_TyC_Cabecera.Definicion2_ActivadaColumn)
-        End Function
-
-        Public Sub SetDefinicion2_ActivadaNull()
-            Me(Me.tablePlantilla_TyC_Cabecera.Definicion2_ActivadaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_Definicion3Null() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_TyC_Cabecera.Nombre_Definicion3Column)
-        End Function
-
-        Public Sub SetNombre_Definicion3Null()
-            Me(Me.tablePlantilla_TyC_Cabecera.Nombre_Definicion3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDefinicion3_ActivadaNull() As Boolean
-            Return Me.IsNull(Me.tablePlantilla_TyC_Cabecera.Definicion3_ActivadaColumn)
-        End Function
-
-        Public Sub SetDefinicion3_ActivadaNull()
-            Me(Me.tablePlantilla_TyC_Cabecera.Definicion3_ActivadaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Plantilla_TyC_CabeceraRowChangeEvent

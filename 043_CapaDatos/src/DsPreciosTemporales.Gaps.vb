@@ -461,81 +461,9 @@ Partial Public Class DsPreciosTemporales
             Return Me.IsNull(Me.tablePrecios_Temporales.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tablePrecios_Temporales.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsArticuloNull() As Boolean
-            Return Me.IsNull(Me.tablePrecios_Temporales.ArticuloColumn)
-        End Function
-
-        Public Sub SetArticuloNull()
-            Me(Me.tablePrecios_Temporales.ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tablePrecios_Temporales.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tablePrecios_Temporales.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio1Null() As Boolean
-            Return Me.IsNull(Me.tablePrecios_Temporales.Precio1Column)
-        End Function
-
-        Public Sub SetPrecio1Null()
-            Me(Me.tablePrecios_Temporales.Precio1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio2Null() As Boolean
-            Return Me.IsNull(Me.tablePrecios_Temporales.Precio2Column)
-        End Function
-
-        Public Sub SetPrecio2Null()
-            Me(Me.tablePrecios_Temporales.Precio2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio3Null() As Boolean
-            Return Me.IsNull(Me.tablePrecios_Temporales.Precio3Column)
-        End Function
-
-        Public Sub SetPrecio3Null()
-            Me(Me.tablePrecios_Temporales.Precio3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio4Null() As Boolean
-            Return Me.IsNull(Me.tablePrecios_Temporales.Precio4Column)
-        End Function
-
-        Public Sub SetPrecio4Null()
-            Me(Me.tablePrecios_Temporales.Precio4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPrecio5Null() As Boolean
-            Return Me.IsNull(Me.tablePrecios_Temporales.Precio5Column)
-        End Function
-
-        Public Sub SetPrecio5Null()
-            Me(Me.tablePrecios_Temporales.Precio5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTarifasGestionNull() As Boolean
-            Return Me.IsNull(Me.tablePrecios_Temporales.TarifasGestionColumn)
-        End Function
-
-        Public Sub SetTarifasGestionNull()
-            Me(Me.tablePrecios_Temporales.TarifasGestionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPreciosPactadosNull() As Boolean
-            Return Me.IsNull(Me.tablePrecios_Temporales.PreciosPactadosColumn)
-        End Function
-
-        Public Sub SetPreciosPactadosNull()
-            Me(Me.tablePrecios_Temporales.PreciosPactadosColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Precios_TemporalesRowChangeEvent

@@ -340,19 +340,6 @@ Partial Public Class DsPresupuestosTpv
             End Set
         End Property
 
-        Public Property Telefono_Cliente() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePresupuestosTpv_Cabecera.Telefono_ClienteColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono_Cliente' in table 'PresupuestosTpv_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePresupuestosTpv_Cabecera.Telefono_ClienteColumn) = value
-            End Set
-        End Property
-
         Public Property Importe() As Decimal
             Get
                 Try 
@@ -431,32 +418,6 @@ Partial Public Class DsPresupuestosTpv
             End Set
         End Property
 
-        Public Property PasadoA_Comanda() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tablePresupuestosTpv_Cabecera.PasadoA_ComandaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PasadoA_Comanda' in table 'PresupuestosTpv_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePresupuestosTpv_Cabecera.PasadoA_ComandaColumn) = value
-            End Set
-        End Property
-
-        Public Property NombreFiscal_Cliente() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablePresupuestosTpv_Cabecera.NombreFiscal_ClienteColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NombreFiscal_Cliente' in table 'PresupuestosTpv_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePresupuestosTpv_Cabecera.NombreFiscal_ClienteColumn) = value
-            End Set
-        End Property
-
         Public Property Pais_Cliente() As String
             Get
                 Try 
@@ -532,19 +493,6 @@ Partial Public Class DsPresupuestosTpv
             End Get
             Set
                 Me(Me.tablePresupuestosTpv_Cabecera.Provincia_ClienteColumn) = value
-            End Set
-        End Property
-
-        Public Property CodigoPais_Cliente() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tablePresupuestosTpv_Cabecera.CodigoPais_ClienteColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoPais_Cliente' in table 'PresupuestosTpv_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePresupuestosTpv_Cabecera.CodigoPais_ClienteColumn) = value
             End Set
         End Property
 
@@ -921,98 +869,13 @@ Partial Public Class DsPresupuestosTpv
             End Set
         End Property
 
-        Public Property Empleado_Linea() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tablePresupuestosTpv_Lineas.Empleado_LineaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado_Linea' in table 'PresupuestosTpv_Lineas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablePresupuestosTpv_Lineas.Empleado_LineaColumn) = value
-            End Set
-        End Property
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tablePresupuestosTpv_Lineas.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tablePresupuestosTpv_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tablePresupuestosTpv_Lineas.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tablePresupuestosTpv_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tablePresupuestosTpv_Lineas.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tablePresupuestosTpv_Lineas.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_ProporcionNull() As Boolean
-            Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.Numero_ProporcionColumn)
-        End Function
-
-        Public Sub SetNumero_ProporcionNull()
-            Me(Me.tablePresupuestosTpv_Lineas.Numero_ProporcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto_PctNull() As Boolean
-            Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.Dto_PctColumn)
-        End Function
-
-        Public Sub SetDto_PctNull()
-            Me(Me.tablePresupuestosTpv_Lineas.Dto_PctColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_LineaNull() As Boolean
-            Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.Total_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_LineaNull()
-            Me(Me.tablePresupuestosTpv_Lineas.Total_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleado_LineaNull() As Boolean
-            Return Me.IsNull(Me.tablePresupuestosTpv_Lineas.Empleado_LineaColumn)
-        End Function
-
-        Public Sub SetEmpleado_LineaNull()
-            Me(Me.tablePresupuestosTpv_Lineas.Empleado_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class PresupuestosTpv_LineasRowChangeEvent

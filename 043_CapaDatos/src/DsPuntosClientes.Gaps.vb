@@ -372,49 +372,13 @@ Partial Public Class DsPuntosClientes
             Return Me.IsNull(Me.tablePuntos_Historico.FechaColumn)
         End Function
 
-        Public Sub SetFechaNull()
-            Me(Me.tablePuntos_Historico.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNlineaNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_Historico.NlineaColumn)
-        End Function
-
-        Public Sub SetNlineaNull()
-            Me(Me.tablePuntos_Historico.NlineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCod_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_Historico.Cod_ClienteColumn)
-        End Function
-
-        Public Sub SetCod_ClienteNull()
-            Me(Me.tablePuntos_Historico.Cod_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tablePuntos_Historico.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tablePuntos_Historico.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tablePuntos_Historico.NombreColumn)
         End Function
-
-        Public Sub SetNombreNull()
-            Me(Me.tablePuntos_Historico.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPuntosNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_Historico.PuntosColumn)
-        End Function
-
-        Public Sub SetPuntosNull()
-            Me(Me.tablePuntos_Historico.PuntosColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Puntos_HistoricoRowChangeEvent

@@ -392,49 +392,13 @@ Partial Public Class DsPuntos_Historico
             Return Me.IsNull(Me.tablePuntos_HistoricoSDO.FechaColumn)
         End Function
 
-        Public Sub SetFechaNull()
-            Me(Me.tablePuntos_HistoricoSDO.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tablePuntos_HistoricoSDO.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tablePuntos_HistoricoSDO.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNlineaNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_HistoricoSDO.NlineaColumn)
-        End Function
-
-        Public Sub SetNlineaNull()
-            Me(Me.tablePuntos_HistoricoSDO.NlineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCod_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_HistoricoSDO.Cod_ClienteColumn)
-        End Function
-
-        Public Sub SetCod_ClienteNull()
-            Me(Me.tablePuntos_HistoricoSDO.Cod_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tablePuntos_HistoricoSDO.NombreColumn)
         End Function
-
-        Public Sub SetNombreNull()
-            Me(Me.tablePuntos_HistoricoSDO.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPuntosNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_HistoricoSDO.PuntosColumn)
-        End Function
-
-        Public Sub SetPuntosNull()
-            Me(Me.tablePuntos_HistoricoSDO.PuntosColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Puntos_HistoricoSDORowChangeEvent
@@ -738,53 +702,17 @@ Partial Public Class DsPuntos_Historico
             End Set
         End Property
 
-        Public Function IsCod_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_Historico.Cod_ClienteColumn)
-        End Function
-
-        Public Sub SetCod_ClienteNull()
-            Me(Me.tablePuntos_Historico.Cod_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNlineaNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_Historico.NlineaColumn)
-        End Function
-
-        Public Sub SetNlineaNull()
-            Me(Me.tablePuntos_Historico.NlineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tablePuntos_Historico.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tablePuntos_Historico.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tablePuntos_Historico.NombreColumn)
         End Function
 
-        Public Sub SetNombreNull()
-            Me(Me.tablePuntos_Historico.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPuntosNull() As Boolean
-            Return Me.IsNull(Me.tablePuntos_Historico.PuntosColumn)
-        End Function
-
-        Public Sub SetPuntosNull()
-            Me(Me.tablePuntos_Historico.PuntosColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tablePuntos_Historico.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tablePuntos_Historico.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Puntos_HistoricoRowChangeEvent

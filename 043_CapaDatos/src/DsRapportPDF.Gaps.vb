@@ -345,32 +345,6 @@ Partial Public Class DsRapportPDF
             Me.tableRapportEnviosPDF = CType(Me.Table,RapportEnviosPDFDataTable)
         End Sub
 
-        Public Property FechaSistema() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableRapportEnviosPDF.FechaSistemaColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FechaSistema' in table 'RapportEnviosPDF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRapportEnviosPDF.FechaSistemaColumn) = value
-            End Set
-        End Property
-
-        Public Property Cod_Terminal() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableRapportEnviosPDF.Cod_TerminalColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Terminal' in table 'RapportEnviosPDF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRapportEnviosPDF.Cod_TerminalColumn) = value
-            End Set
-        End Property
-
         Public Property Cliente() As Decimal
             Get
                 Try 
@@ -397,32 +371,6 @@ Partial Public Class DsRapportPDF
             End Set
         End Property
 
-        Public Property Email_Origen() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRapportEnviosPDF.Email_OrigenColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Email_Origen' in table 'RapportEnviosPDF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRapportEnviosPDF.Email_OrigenColumn) = value
-            End Set
-        End Property
-
-        Public Property Email_Destino() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRapportEnviosPDF.Email_DestinoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Email_Destino' in table 'RapportEnviosPDF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRapportEnviosPDF.Email_DestinoColumn) = value
-            End Set
-        End Property
-
         Public Property Asunto() As String
             Get
                 Try 
@@ -433,19 +381,6 @@ Partial Public Class DsRapportPDF
             End Get
             Set
                 Me(Me.tableRapportEnviosPDF.AsuntoColumn) = value
-            End Set
-        End Property
-
-        Public Property Fichero_Adjunto() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRapportEnviosPDF.Fichero_AdjuntoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fichero_Adjunto' in table 'RapportEnviosPDF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRapportEnviosPDF.Fichero_AdjuntoColumn) = value
             End Set
         End Property
 
@@ -461,120 +396,6 @@ Partial Public Class DsRapportPDF
                 Me(Me.tableRapportEnviosPDF.EnviadoColumn) = value
             End Set
         End Property
-
-        Public Property MsgErrorEnEnvio() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRapportEnviosPDF.MsgErrorEnEnvioColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'MsgErrorEnEnvio' in table 'RapportEnviosPDF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRapportEnviosPDF.MsgErrorEnEnvioColumn) = value
-            End Set
-        End Property
-
-        Public Property idDocumento() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRapportEnviosPDF.idDocumentoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'idDocumento' in table 'RapportEnviosPDF' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRapportEnviosPDF.idDocumentoColumn) = value
-            End Set
-        End Property
-
-        Public Function IsFechaSistemaNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.FechaSistemaColumn)
-        End Function
-
-        Public Sub SetFechaSistemaNull()
-            Me(Me.tableRapportEnviosPDF.FechaSistemaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCod_TerminalNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.Cod_TerminalColumn)
-        End Function
-
-        Public Sub SetCod_TerminalNull()
-            Me(Me.tableRapportEnviosPDF.Cod_TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsClienteNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.ClienteColumn)
-        End Function
-
-        Public Sub SetClienteNull()
-            Me(Me.tableRapportEnviosPDF.ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_ComercialNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.Nombre_ComercialColumn)
-        End Function
-
-        Public Sub SetNombre_ComercialNull()
-            Me(Me.tableRapportEnviosPDF.Nombre_ComercialColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmail_OrigenNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.Email_OrigenColumn)
-        End Function
-
-        Public Sub SetEmail_OrigenNull()
-            Me(Me.tableRapportEnviosPDF.Email_OrigenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmail_DestinoNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.Email_DestinoColumn)
-        End Function
-
-        Public Sub SetEmail_DestinoNull()
-            Me(Me.tableRapportEnviosPDF.Email_DestinoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAsuntoNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.AsuntoColumn)
-        End Function
-
-        Public Sub SetAsuntoNull()
-            Me(Me.tableRapportEnviosPDF.AsuntoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFichero_AdjuntoNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.Fichero_AdjuntoColumn)
-        End Function
-
-        Public Sub SetFichero_AdjuntoNull()
-            Me(Me.tableRapportEnviosPDF.Fichero_AdjuntoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEnviadoNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.EnviadoColumn)
-        End Function
-
-        Public Sub SetEnviadoNull()
-            Me(Me.tableRapportEnviosPDF.EnviadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMsgErrorEnEnvioNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.MsgErrorEnEnvioColumn)
-        End Function
-
-        Public Sub SetMsgErrorEnEnvioNull()
-            Me(Me.tableRapportEnviosPDF.MsgErrorEnEnvioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsidDocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableRapportEnviosPDF.idDocumentoColumn)
-        End Function
-
-        Public Sub SetidDocumentoNull()
-            Me(Me.tableRapportEnviosPDF.idDocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class RapportEnviosPDFRowChangeEvent

@@ -380,19 +380,6 @@ Partial Public Class DsRecargasMovilHistorico
             End Set
         End Property
 
-        Public Property Movimiento() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableRecargasMovil_Historico.MovimientoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Movimiento' in table 'RecargasMovil_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRecargasMovil_Historico.MovimientoColumn) = value
-            End Set
-        End Property
-
         Public Property Operacion() As String
             Get
                 Try 
@@ -416,19 +403,6 @@ Partial Public Class DsRecargasMovilHistorico
             End Get
             Set
                 Me(Me.tableRecargasMovil_Historico.FechaColumn) = value
-            End Set
-        End Property
-
-        Public Property Operador() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRecargasMovil_Historico.OperadorColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Operador' in table 'RecargasMovil_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRecargasMovil_Historico.OperadorColumn) = value
             End Set
         End Property
 
@@ -471,58 +445,6 @@ Partial Public Class DsRecargasMovilHistorico
             End Set
         End Property
 
-        Public Property ReferenciaLocal() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRecargasMovil_Historico.ReferenciaLocalColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ReferenciaLocal' in table 'RecargasMovil_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRecargasMovil_Historico.ReferenciaLocalColumn) = value
-            End Set
-        End Property
-
-        Public Property ReferenciaLocalCliente() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRecargasMovil_Historico.ReferenciaLocalClienteColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ReferenciaLocalCliente' in table 'RecargasMovil_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRecargasMovil_Historico.ReferenciaLocalClienteColumn) = value
-            End Set
-        End Property
-
-        Public Property ReferenciaAnul() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRecargasMovil_Historico.ReferenciaAnulColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ReferenciaAnul' in table 'RecargasMovil_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRecargasMovil_Historico.ReferenciaAnulColumn) = value
-            End Set
-        End Property
-
-        Public Property Telefono_ATC() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableRecargasMovil_Historico.Telefono_ATCColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono_ATC' in table 'RecargasMovil_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableRecargasMovil_Historico.Telefono_ATCColumn) = value
-            End Set
-        End Property
-
         Public Property Anulada() As Boolean
             Get
                 Try 
@@ -540,105 +462,9 @@ Partial Public Class DsRecargasMovilHistorico
             Return Me.IsNull(Me.tableRecargasMovil_Historico.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableRecargasMovil_Historico.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMovimientoNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.MovimientoColumn)
-        End Function
-
-        Public Sub SetMovimientoNull()
-            Me(Me.tableRecargasMovil_Historico.MovimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOperacionNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.OperacionColumn)
-        End Function
-
-        Public Sub SetOperacionNull()
-            Me(Me.tableRecargasMovil_Historico.OperacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableRecargasMovil_Historico.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableRecargasMovil_Historico.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOperadorNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.OperadorColumn)
-        End Function
-
-        Public Sub SetOperadorNull()
-            Me(Me.tableRecargasMovil_Historico.OperadorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefonoNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.TelefonoColumn)
-        End Function
-
-        Public Sub SetTelefonoNull()
-            Me(Me.tableRecargasMovil_Historico.TelefonoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableRecargasMovil_Historico.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.ReferenciaColumn)
-        End Function
-
-        Public Sub SetReferenciaNull()
-            Me(Me.tableRecargasMovil_Historico.ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReferenciaLocalNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.ReferenciaLocalColumn)
-        End Function
-
-        Public Sub SetReferenciaLocalNull()
-            Me(Me.tableRecargasMovil_Historico.ReferenciaLocalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReferenciaLocalClienteNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.ReferenciaLocalClienteColumn)
-        End Function
-
-        Public Sub SetReferenciaLocalClienteNull()
-            Me(Me.tableRecargasMovil_Historico.ReferenciaLocalClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReferenciaAnulNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.ReferenciaAnulColumn)
-        End Function
-
-        Public Sub SetReferenciaAnulNull()
-            Me(Me.tableRecargasMovil_Historico.ReferenciaAnulColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono_ATCNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.Telefono_ATCColumn)
-        End Function
-
-        Public Sub SetTelefono_ATCNull()
-            Me(Me.tableRecargasMovil_Historico.Telefono_ATCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAnuladaNull() As Boolean
-            Return Me.IsNull(Me.tableRecargasMovil_Historico.AnuladaColumn)
-        End Function
-
-        Public Sub SetAnuladaNull()
-            Me(Me.tableRecargasMovil_Historico.AnuladaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class RecargasMovil_HistoricoRowChangeEvent

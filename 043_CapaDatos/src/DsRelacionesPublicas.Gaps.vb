@@ -463,85 +463,13 @@ Partial Public Class DsRelacionesPublicas
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableRelaciones_Publicas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableRelaciones_Publicas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tableRelaciones_Publicas.NombreColumn)
         End Function
 
-        Public Sub SetNombreNull()
-            Me(Me.tableRelaciones_Publicas.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDireccionNull() As Boolean
-            Return Me.IsNull(Me.tableRelaciones_Publicas.DireccionColumn)
-        End Function
-
-        Public Sub SetDireccionNull()
-            Me(Me.tableRelaciones_Publicas.DireccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_PostalNull() As Boolean
-            Return Me.IsNull(Me.tableRelaciones_Publicas.Codigo_PostalColumn)
-        End Function
-
-        Public Sub SetCodigo_PostalNull()
-            Me(Me.tableRelaciones_Publicas.Codigo_PostalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPoblacionNull() As Boolean
             Return Me.IsNull(Me.tableRelaciones_Publicas.PoblacionColumn)
         End Function
-
-        Public Sub SetPoblacionNull()
-            Me(Me.tableRelaciones_Publicas.PoblacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono1Null() As Boolean
-            Return Me.IsNull(Me.tableRelaciones_Publicas.Telefono1Column)
-        End Function
-
-        Public Sub SetTelefono1Null()
-            Me(Me.tableRelaciones_Publicas.Telefono1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono2Null() As Boolean
-            Return Me.IsNull(Me.tableRelaciones_Publicas.Telefono2Column)
-        End Function
-
-        Public Sub SetTelefono2Null()
-            Me(Me.tableRelaciones_Publicas.Telefono2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNifNull() As Boolean
-            Return Me.IsNull(Me.tableRelaciones_Publicas.NifColumn)
-        End Function
-
-        Public Sub SetNifNull()
-            Me(Me.tableRelaciones_Publicas.NifColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComisionNull() As Boolean
-            Return Me.IsNull(Me.tableRelaciones_Publicas.ComisionColumn)
-        End Function
-
-        Public Sub SetComisionNull()
-            Me(Me.tableRelaciones_Publicas.ComisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsObservacionesNull() As Boolean
-            Return Me.IsNull(Me.tableRelaciones_Publicas.ObservacionesColumn)
-        End Function
-
-        Public Sub SetObservacionesNull()
-            Me(Me.tableRelaciones_Publicas.ObservacionesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Relaciones_PublicasRowChangeEvent

@@ -511,101 +511,13 @@ Partial Public Class DsRepartidores
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableRepartidores.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombreNull() As Boolean
             Return Me.IsNull(Me.tableRepartidores.NombreColumn)
         End Function
 
-        Public Sub SetNombreNull()
-            Me(Me.tableRepartidores.NombreColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDireccionNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.DireccionColumn)
-        End Function
-
-        Public Sub SetDireccionNull()
-            Me(Me.tableRepartidores.DireccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_PostalNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.Codigo_PostalColumn)
-        End Function
-
-        Public Sub SetCodigo_PostalNull()
-            Me(Me.tableRepartidores.Codigo_PostalColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPoblacionNull() As Boolean
             Return Me.IsNull(Me.tableRepartidores.PoblacionColumn)
         End Function
-
-        Public Sub SetPoblacionNull()
-            Me(Me.tableRepartidores.PoblacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsProvinciaNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.ProvinciaColumn)
-        End Function
-
-        Public Sub SetProvinciaNull()
-            Me(Me.tableRepartidores.ProvinciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTel_FijoNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.Tel_FijoColumn)
-        End Function
-
-        Public Sub SetTel_FijoNull()
-            Me(Me.tableRepartidores.Tel_FijoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTel_MovilNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.Tel_MovilColumn)
-        End Function
-
-        Public Sub SetTel_MovilNull()
-            Me(Me.tableRepartidores.Tel_MovilColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNIFNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.NIFColumn)
-        End Function
-
-        Public Sub SetNIFNull()
-            Me(Me.tableRepartidores.NIFColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_ComisionNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.Tipo_ComisionColumn)
-        End Function
-
-        Public Sub SetTipo_ComisionNull()
-            Me(Me.tableRepartidores.Tipo_ComisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsE_MailNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.E_MailColumn)
-        End Function
-
-        Public Sub SetE_MailNull()
-            Me(Me.tableRepartidores.E_MailColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsObservacionesNull() As Boolean
-            Return Me.IsNull(Me.tableRepartidores.ObservacionesColumn)
-        End Function
-
-        Public Sub SetObservacionesNull()
-            Me(Me.tableRepartidores.ObservacionesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class RepartidoresRowChangeEvent

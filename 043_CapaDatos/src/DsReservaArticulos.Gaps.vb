@@ -373,66 +373,13 @@ Partial Public Class DsReservaArticulos
             End Set
         End Property
 
-        Public Property Entrega_A_Cuenta() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservaArticulos_Cabecera.Entrega_A_CuentaColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Entrega_A_Cuenta' in table 'ReservaArticulos_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservaArticulos_Cabecera.Entrega_A_CuentaColumn) = value
-            End Set
-        End Property
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Cabecera.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableReservaArticulos_Cabecera.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableReservaArticulos_Cabecera.FechaColumn)
         End Function
 
-        Public Sub SetFechaNull()
-            Me(Me.tableReservaArticulos_Cabecera.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Cabecera.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableReservaArticulos_Cabecera.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombre_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableReservaArticulos_Cabecera.Nombre_ClienteColumn)
         End Function
-
-        Public Sub SetNombre_ClienteNull()
-            Me(Me.tableReservaArticulos_Cabecera.Nombre_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Cabecera.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableReservaArticulos_Cabecera.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEntrega_A_CuentaNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Cabecera.Entrega_A_CuentaColumn)
-        End Function
-
-        Public Sub SetEntrega_A_CuentaNull()
-            Me(Me.tableReservaArticulos_Cabecera.Entrega_A_CuentaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ReservaArticulos_CabeceraRowChangeEvent
@@ -903,109 +850,13 @@ Partial Public Class DsReservaArticulos
             End Set
         End Property
 
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableReservaArticulos_Lineas.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableReservaArticulos_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPLUNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.PLUColumn)
-        End Function
-
-        Public Sub SetPLUNull()
-            Me(Me.tableReservaArticulos_Lineas.PLUColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableReservaArticulos_Lineas.DescripcionColumn)
         End Function
 
-        Public Sub SetDescripcionNull()
-            Me(Me.tableReservaArticulos_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUnidadesNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.UnidadesColumn)
-        End Function
-
-        Public Sub SetUnidadesNull()
-            Me(Me.tableReservaArticulos_Lineas.UnidadesColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsPrecioNull() As Boolean
             Return Me.IsNull(Me.tableReservaArticulos_Lineas.PrecioColumn)
         End Function
-
-        Public Sub SetPrecioNull()
-            Me(Me.tableReservaArticulos_Lineas.PrecioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto_PctNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.Dto_PctColumn)
-        End Function
-
-        Public Sub SetDto_PctNull()
-            Me(Me.tableReservaArticulos_Lineas.Dto_PctColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDto_ImporteNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.Dto_ImporteColumn)
-        End Function
-
-        Public Sub SetDto_ImporteNull()
-            Me(Me.tableReservaArticulos_Lineas.Dto_ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_LineaNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.Total_LineaColumn)
-        End Function
-
-        Public Sub SetTotal_LineaNull()
-            Me(Me.tableReservaArticulos_Lineas.Total_LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTyCNull() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.TyCColumn)
-        End Function
-
-        Public Sub SetTyCNull()
-            Me(Me.tableReservaArticulos_Lineas.TyCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTyCD1Null() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.TyCD1Column)
-        End Function
-
-        Public Sub SetTyCD1Null()
-            Me(Me.tableReservaArticulos_Lineas.TyCD1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTyCD2Null() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.TyCD2Column)
-        End Function
-
-        Public Sub SetTyCD2Null()
-            Me(Me.tableReservaArticulos_Lineas.TyCD2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTyCD3Null() As Boolean
-            Return Me.IsNull(Me.tableReservaArticulos_Lineas.TyCD3Column)
-        End Function
-
-        Public Sub SetTyCD3Null()
-            Me(Me.tableReservaArticulos_Lineas.TyCD3Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class ReservaArticulos_LineasRowChangeEvent

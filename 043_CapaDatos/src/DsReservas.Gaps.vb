@@ -367,19 +367,6 @@ Partial Public Class DsReservas
             End Set
         End Property
 
-        Public Property DiaYHora() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_CabeceraConsulta.DiaYHoraColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiaYHora' in table 'Reservas_CabeceraConsulta' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_CabeceraConsulta.DiaYHoraColumn) = value
-            End Set
-        End Property
-
         Public Property Cliente() As String
             Get
                 Try 
@@ -457,78 +444,6 @@ Partial Public Class DsReservas
                 Me(Me.tableReservas_CabeceraConsulta.NotasColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableReservas_CabeceraConsulta.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableReservas_CabeceraConsulta.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDiaYHoraNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.DiaYHoraColumn)
-        End Function
-
-        Public Sub SetDiaYHoraNull()
-            Me(Me.tableReservas_CabeceraConsulta.DiaYHoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsClienteNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.ClienteColumn)
-        End Function
-
-        Public Sub SetClienteNull()
-            Me(Me.tableReservas_CabeceraConsulta.ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono1Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.Telefono1Column)
-        End Function
-
-        Public Sub SetTelefono1Null()
-            Me(Me.tableReservas_CabeceraConsulta.Telefono1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono2Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.Telefono2Column)
-        End Function
-
-        Public Sub SetTelefono2Null()
-            Me(Me.tableReservas_CabeceraConsulta.Telefono2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComensalesNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.ComensalesColumn)
-        End Function
-
-        Public Sub SetComensalesNull()
-            Me(Me.tableReservas_CabeceraConsulta.ComensalesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableReservas_CabeceraConsulta.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNotasNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_CabeceraConsulta.NotasColumn)
-        End Function
-
-        Public Sub SetNotasNull()
-            Me(Me.tableReservas_CabeceraConsulta.NotasColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Reservas_CabeceraConsultaRowChangeEvent
@@ -822,19 +737,6 @@ Partial Public Class DsReservas
             End Set
         End Property
 
-        Public Property DiaYHora() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Cabecera.DiaYHoraColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DiaYHora' in table 'Reservas_Cabecera' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Cabecera.DiaYHoraColumn) = value
-            End Set
-        End Property
-
         Public Property Cliente() As String
             Get
                 Try 
@@ -925,86 +827,6 @@ Partial Public Class DsReservas
                 Me(Me.tableReservas_Cabecera.CodClienteColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableReservas_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTurnoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.TurnoColumn)
-        End Function
-
-        Public Sub SetTurnoNull()
-            Me(Me.tableReservas_Cabecera.TurnoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDiaYHoraNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.DiaYHoraColumn)
-        End Function
-
-        Public Sub SetDiaYHoraNull()
-            Me(Me.tableReservas_Cabecera.DiaYHoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsClienteNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.ClienteColumn)
-        End Function
-
-        Public Sub SetClienteNull()
-            Me(Me.tableReservas_Cabecera.ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono1Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.Telefono1Column)
-        End Function
-
-        Public Sub SetTelefono1Null()
-            Me(Me.tableReservas_Cabecera.Telefono1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono2Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.Telefono2Column)
-        End Function
-
-        Public Sub SetTelefono2Null()
-            Me(Me.tableReservas_Cabecera.Telefono2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComensalesNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.ComensalesColumn)
-        End Function
-
-        Public Sub SetComensalesNull()
-            Me(Me.tableReservas_Cabecera.ComensalesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableReservas_Cabecera.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNotasNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.NotasColumn)
-        End Function
-
-        Public Sub SetNotasNull()
-            Me(Me.tableReservas_Cabecera.NotasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodClienteNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Cabecera.CodClienteColumn)
-        End Function
-
-        Public Sub SetCodClienteNull()
-            Me(Me.tableReservas_Cabecera.CodClienteColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Reservas_CabeceraRowChangeEvent

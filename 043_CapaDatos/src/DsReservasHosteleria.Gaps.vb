@@ -445,45 +445,6 @@ Partial Public Class DsReservasHosteleria
             End Set
         End Property
 
-        Public Property FechaQueHacemosLaReserva() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.FechaQueHacemosLaReservaColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FechaQueHacemosLaReserva' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.FechaQueHacemosLaReservaColumn) = value
-            End Set
-        End Property
-
-        Public Property Comida() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.ComidaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comida' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.ComidaColumn) = value
-            End Set
-        End Property
-
-        Public Property Cena() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.CenaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cena' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.CenaColumn) = value
-            End Set
-        End Property
-
         Public Property Codigo_Cliente() As Decimal
             Get
                 Try 
@@ -510,19 +471,6 @@ Partial Public Class DsReservasHosteleria
             End Set
         End Property
 
-        Public Property Telefono_Cliente() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.Telefono_ClienteColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Telefono_Cliente' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.Telefono_ClienteColumn) = value
-            End Set
-        End Property
-
         Public Property Comensales() As Decimal
             Get
                 Try 
@@ -533,84 +481,6 @@ Partial Public Class DsReservasHosteleria
             End Get
             Set
                 Me(Me.tableReservas_Hosteleria.ComensalesColumn) = value
-            End Set
-        End Property
-
-        Public Property CantidadMesasDe_2() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.CantidadMesasDe_2Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CantidadMesasDe_2' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.CantidadMesasDe_2Column) = value
-            End Set
-        End Property
-
-        Public Property CantidadMesasDe_4() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.CantidadMesasDe_4Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CantidadMesasDe_4' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.CantidadMesasDe_4Column) = value
-            End Set
-        End Property
-
-        Public Property CantidadMesasDe_5() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.CantidadMesasDe_5Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CantidadMesasDe_5' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.CantidadMesasDe_5Column) = value
-            End Set
-        End Property
-
-        Public Property CantidadMesasDe_6() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.CantidadMesasDe_6Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CantidadMesasDe_6' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.CantidadMesasDe_6Column) = value
-            End Set
-        End Property
-
-        Public Property CantidadMesasDe_8() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.CantidadMesasDe_8Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CantidadMesasDe_8' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.CantidadMesasDe_8Column) = value
-            End Set
-        End Property
-
-        Public Property CantidadMesasDe_10() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.CantidadMesasDe_10Column),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'CantidadMesasDe_10' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.CantidadMesasDe_10Column) = value
             End Set
         End Property
 
@@ -653,19 +523,6 @@ Partial Public Class DsReservasHosteleria
             End Set
         End Property
 
-        Public Property FechaSinHora_Reserva() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Hosteleria.FechaSinHora_ReservaColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FechaSinHora_Reserva' in table 'Reservas_Hosteleria' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Hosteleria.FechaSinHora_ReservaColumn) = value
-            End Set
-        End Property
-
         Public Property Descuento() As Decimal
             Get
                 Try 
@@ -679,157 +536,9 @@ Partial Public Class DsReservasHosteleria
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableReservas_Hosteleria.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaQueHacemosLaReservaNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.FechaQueHacemosLaReservaColumn)
-        End Function
-
-        Public Sub SetFechaQueHacemosLaReservaNull()
-            Me(Me.tableReservas_Hosteleria.FechaQueHacemosLaReservaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComidaNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.ComidaColumn)
-        End Function
-
-        Public Sub SetComidaNull()
-            Me(Me.tableReservas_Hosteleria.ComidaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCenaNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.CenaColumn)
-        End Function
-
-        Public Sub SetCenaNull()
-            Me(Me.tableReservas_Hosteleria.CenaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.Codigo_ClienteColumn)
-        End Function
-
-        Public Sub SetCodigo_ClienteNull()
-            Me(Me.tableReservas_Hosteleria.Codigo_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsNombre_ClienteNull() As Boolean
             Return Me.IsNull(Me.tableReservas_Hosteleria.Nombre_ClienteColumn)
         End Function
-
-        Public Sub SetNombre_ClienteNull()
-            Me(Me.tableReservas_Hosteleria.Nombre_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefono_ClienteNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.Telefono_ClienteColumn)
-        End Function
-
-        Public Sub SetTelefono_ClienteNull()
-            Me(Me.tableReservas_Hosteleria.Telefono_ClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComensalesNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.ComensalesColumn)
-        End Function
-
-        Public Sub SetComensalesNull()
-            Me(Me.tableReservas_Hosteleria.ComensalesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCantidadMesasDe_2Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.CantidadMesasDe_2Column)
-        End Function
-
-        Public Sub SetCantidadMesasDe_2Null()
-            Me(Me.tableReservas_Hosteleria.CantidadMesasDe_2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCantidadMesasDe_4Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.CantidadMesasDe_4Column)
-        End Function
-
-        Public Sub SetCantidadMesasDe_4Null()
-            Me(Me.tableReservas_Hosteleria.CantidadMesasDe_4Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCantidadMesasDe_5Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.CantidadMesasDe_5Column)
-        End Function
-
-        Public Sub SetCantidadMesasDe_5Null()
-            Me(Me.tableReservas_Hosteleria.CantidadMesasDe_5Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCantidadMesasDe_6Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.CantidadMesasDe_6Column)
-        End Function
-
-        Public Sub SetCantidadMesasDe_6Null()
-            Me(Me.tableReservas_Hosteleria.CantidadMesasDe_6Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCantidadMesasDe_8Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.CantidadMesasDe_8Column)
-        End Function
-
-        Public Sub SetCantidadMesasDe_8Null()
-            Me(Me.tableReservas_Hosteleria.CantidadMesasDe_8Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCantidadMesasDe_10Null() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.CantidadMesasDe_10Column)
-        End Function
-
-        Public Sub SetCantidadMesasDe_10Null()
-            Me(Me.tableReservas_Hosteleria.CantidadMesasDe_10Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNotasNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.NotasColumn)
-        End Function
-
-        Public Sub SetNotasNull()
-            Me(Me.tableReservas_Hosteleria.NotasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaHora_ReservaNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.FechaHora_ReservaColumn)
-        End Function
-
-        Public Sub SetFechaHora_ReservaNull()
-            Me(Me.tableReservas_Hosteleria.FechaHora_ReservaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableReservas_Hosteleria.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaSinHora_ReservaNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.FechaSinHora_ReservaColumn)
-        End Function
-
-        Public Sub SetFechaSinHora_ReservaNull()
-            Me(Me.tableReservas_Hosteleria.FechaSinHora_ReservaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDescuentoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Hosteleria.DescuentoColumn)
-        End Function
-
-        Public Sub SetDescuentoNull()
-            Me(Me.tableReservas_Hosteleria.DescuentoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Reservas_HosteleriaRowChangeEvent

@@ -385,19 +385,6 @@ Partial Public Class DsReservasRapidas
             End Set
         End Property
 
-        Public Property Pax() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Rapidas.PaxColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pax' in table 'Reservas_Rapidas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Rapidas.PaxColumn) = value
-            End Set
-        End Property
-
         Public Property Mesa() As Decimal
             Get
                 Try 
@@ -408,32 +395,6 @@ Partial Public Class DsReservasRapidas
             End Get
             Set
                 Me(Me.tableReservas_Rapidas.MesaColumn) = value
-            End Set
-        End Property
-
-        Public Property AvisoEnviado() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Rapidas.AvisoEnviadoColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AvisoEnviado' in table 'Reservas_Rapidas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Rapidas.AvisoEnviadoColumn) = value
-            End Set
-        End Property
-
-        Public Property HoraAviso() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableReservas_Rapidas.HoraAvisoColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'HoraAviso' in table 'Reservas_Rapidas' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableReservas_Rapidas.HoraAvisoColumn) = value
             End Set
         End Property
 
@@ -462,86 +423,6 @@ Partial Public Class DsReservasRapidas
                 Me(Me.tableReservas_Rapidas.ObservacionesColumn) = value
             End Set
         End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableReservas_Rapidas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombreClienteNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.NombreClienteColumn)
-        End Function
-
-        Public Sub SetNombreClienteNull()
-            Me(Me.tableReservas_Rapidas.NombreClienteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefonoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.TelefonoColumn)
-        End Function
-
-        Public Sub SetTelefonoNull()
-            Me(Me.tableReservas_Rapidas.TelefonoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMailNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.MailColumn)
-        End Function
-
-        Public Sub SetMailNull()
-            Me(Me.tableReservas_Rapidas.MailColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPaxNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.PaxColumn)
-        End Function
-
-        Public Sub SetPaxNull()
-            Me(Me.tableReservas_Rapidas.PaxColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMesaNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.MesaColumn)
-        End Function
-
-        Public Sub SetMesaNull()
-            Me(Me.tableReservas_Rapidas.MesaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAvisoEnviadoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.AvisoEnviadoColumn)
-        End Function
-
-        Public Sub SetAvisoEnviadoNull()
-            Me(Me.tableReservas_Rapidas.AvisoEnviadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHoraAvisoNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.HoraAvisoColumn)
-        End Function
-
-        Public Sub SetHoraAvisoNull()
-            Me(Me.tableReservas_Rapidas.HoraAvisoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableReservas_Rapidas.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsObservacionesNull() As Boolean
-            Return Me.IsNull(Me.tableReservas_Rapidas.ObservacionesColumn)
-        End Function
-
-        Public Sub SetObservacionesNull()
-            Me(Me.tableReservas_Rapidas.ObservacionesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Reservas_RapidasRowChangeEvent

@@ -463,85 +463,9 @@ Partial Public Class DsSalones
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableSalones.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableSalones.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableSalones.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMesa_InicialNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.Mesa_InicialColumn)
-        End Function
-
-        Public Sub SetMesa_InicialNull()
-            Me(Me.tableSalones.Mesa_InicialColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMesa_FinalNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.Mesa_FinalColumn)
-        End Function
-
-        Public Sub SetMesa_FinalNull()
-            Me(Me.tableSalones.Mesa_FinalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPedir_ComensalesNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.Pedir_ComensalesColumn)
-        End Function
-
-        Public Sub SetPedir_ComensalesNull()
-            Me(Me.tableSalones.Pedir_ComensalesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRecargoNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.RecargoColumn)
-        End Function
-
-        Public Sub SetRecargoNull()
-            Me(Me.tableSalones.RecargoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEntrada_Por_NevelesNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.Entrada_Por_NevelesColumn)
-        End Function
-
-        Public Sub SetEntrada_Por_NevelesNull()
-            Me(Me.tableSalones.Entrada_Por_NevelesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsVisualizacion_Por_NivelesNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.Visualizacion_Por_NivelesColumn)
-        End Function
-
-        Public Sub SetVisualizacion_Por_NivelesNull()
-            Me(Me.tableSalones.Visualizacion_Por_NivelesColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUsar_Solo_Mesas_RangoNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.Usar_Solo_Mesas_RangoColumn)
-        End Function
-
-        Public Sub SetUsar_Solo_Mesas_RangoNull()
-            Me(Me.tableSalones.Usar_Solo_Mesas_RangoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsObligatorio_EntrarComensalesNull() As Boolean
-            Return Me.IsNull(Me.tableSalones.Obligatorio_EntrarComensalesColumn)
-        End Function
-
-        Public Sub SetObligatorio_EntrarComensalesNull()
-            Me(Me.tableSalones.Obligatorio_EntrarComensalesColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class SalonesRowChangeEvent

@@ -900,87 +900,9 @@ Partial Public Class DsSeriesTpv
             End Set
         End Property
 
-        Public Property Cuenta_PGC_Recargo_Ventas() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_Recargo_VentasColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cuenta_PGC_Recargo_Ventas' in table 'SeriesTpv_IvasPGC' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_Recargo_VentasColumn) = value
-            End Set
-        End Property
-
-        Public Property Cuenta_PGC_Ventas_Iva_Con_Recargo() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_Ventas_Iva_Con_RecargoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cuenta_PGC_Ventas_Iva_Con_Recargo' in table 'SeriesTpv_IvasPGC' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_Ventas_Iva_Con_RecargoColumn) = value
-            End Set
-        End Property
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableSeriesTpv_IvasPGC.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableSeriesTpv_IvasPGC.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableSeriesTpv_IvasPGC.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableSeriesTpv_IvasPGC.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIvaNull() As Boolean
-            Return Me.IsNull(Me.tableSeriesTpv_IvasPGC.IvaColumn)
-        End Function
-
-        Public Sub SetIvaNull()
-            Me(Me.tableSeriesTpv_IvasPGC.IvaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRecargoNull() As Boolean
-            Return Me.IsNull(Me.tableSeriesTpv_IvasPGC.RecargoColumn)
-        End Function
-
-        Public Sub SetRecargoNull()
-            Me(Me.tableSeriesTpv_IvasPGC.RecargoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsCuenta_PGC_VentasNull() As Boolean
             Return Me.IsNull(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_VentasColumn)
         End Function
-
-        Public Sub SetCuenta_PGC_VentasNull()
-            Me(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_VentasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCuenta_PGC_Recargo_VentasNull() As Boolean
-            Return Me.IsNull(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_Recargo_VentasColumn)
-        End Function
-
-        Public Sub SetCuenta_PGC_Recargo_VentasNull()
-            Me(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_Recargo_VentasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCuenta_PGC_Ventas_Iva_Con_RecargoNull() As Boolean
-            Return Me.IsNull(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_Ventas_Iva_Con_RecargoColumn)
-        End Function
-
-        Public Sub SetCuenta_PGC_Ventas_Iva_Con_RecargoNull()
-            Me(Me.tableSeriesTpv_IvasPGC.Cuenta_PGC_Ventas_Iva_Con_RecargoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class SeriesTpv_IvasPGCRowChangeEvent

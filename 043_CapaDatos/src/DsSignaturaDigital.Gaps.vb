@@ -392,19 +392,6 @@ Partial Public Class DsSignaturaDigital
             End Set
         End Property
 
-        Public Property IdCertificado() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSignaturaDigital.IdCertificadoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'IdCertificado' in table 'SignaturaDigital' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSignaturaDigital.IdCertificadoColumn) = value
-            End Set
-        End Property
-
         Public Property RutaImagen() As String
             Get
                 Try 
@@ -428,19 +415,6 @@ Partial Public Class DsSignaturaDigital
             End Get
             Set
                 Me(Me.tableSignaturaDigital.NombreSignaturaColumn) = value
-            End Set
-        End Property
-
-        Public Property Ubicaci_n() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSignaturaDigital.Ubicaci_nColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ubicación' in table 'SignaturaDigital' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSignaturaDigital.Ubicaci_nColumn) = value
             End Set
         End Property
 
@@ -470,174 +444,9 @@ Partial Public Class DsSignaturaDigital
             End Set
         End Property
 
-        Public Property LTV() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableSignaturaDigital.LTVColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'LTV' in table 'SignaturaDigital' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSignaturaDigital.LTVColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStamp() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableSignaturaDigital.TimeStampColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStamp' in table 'SignaturaDigital' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSignaturaDigital.TimeStampColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStampServerURL() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSignaturaDigital.TimeStampServerURLColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStampServerURL' in table 'SignaturaDigital' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSignaturaDigital.TimeStampServerURLColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStampServerUser() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSignaturaDigital.TimeStampServerUserColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStampServerUser' in table 'SignaturaDigital' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSignaturaDigital.TimeStampServerUserColumn) = value
-            End Set
-        End Property
-
-        Public Property TimeStampServerPassword() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableSignaturaDigital.TimeStampServerPasswordColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TimeStampServerPassword' in table 'SignaturaDigital' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableSignaturaDigital.TimeStampServerPasswordColumn) = value
-            End Set
-        End Property
-
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableSignaturaDigital.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableSignaturaDigital.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableSignaturaDigital.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIdCertificadoNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.IdCertificadoColumn)
-        End Function
-
-        Public Sub SetIdCertificadoNull()
-            Me(Me.tableSignaturaDigital.IdCertificadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRutaImagenNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.RutaImagenColumn)
-        End Function
-
-        Public Sub SetRutaImagenNull()
-            Me(Me.tableSignaturaDigital.RutaImagenColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombreSignaturaNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.NombreSignaturaColumn)
-        End Function
-
-        Public Sub SetNombreSignaturaNull()
-            Me(Me.tableSignaturaDigital.NombreSignaturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsUbicaci_nNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.Ubicaci_nColumn)
-        End Function
-
-        Public Sub SetUbicaci_nNull()
-            Me(Me.tableSignaturaDigital.Ubicaci_nColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContactoNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.ContactoColumn)
-        End Function
-
-        Public Sub SetContactoNull()
-            Me(Me.tableSignaturaDigital.ContactoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRazonSignaturaNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.RazonSignaturaColumn)
-        End Function
-
-        Public Sub SetRazonSignaturaNull()
-            Me(Me.tableSignaturaDigital.RazonSignaturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLTVNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.LTVColumn)
-        End Function
-
-        Public Sub SetLTVNull()
-            Me(Me.tableSignaturaDigital.LTVColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTimeStampNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.TimeStampColumn)
-        End Function
-
-        Public Sub SetTimeStampNull()
-            Me(Me.tableSignaturaDigital.TimeStampColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTimeStampServerURLNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.TimeStampServerURLColumn)
-        End Function
-
-        Public Sub SetTimeStampServerURLNull()
-            Me(Me.tableSignaturaDigital.TimeStampServerURLColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTimeStampServerUserNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.TimeStampServerUserColumn)
-        End Function
-
-        Public Sub SetTimeStampServerUserNull()
-            Me(Me.tableSignaturaDigital.TimeStampServerUserColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTimeStampServerPasswordNull() As Boolean
-            Return Me.IsNull(Me.tableSignaturaDigital.TimeStampServerPasswordColumn)
-        End Function
-
-        Public Sub SetTimeStampServerPasswordNull()
-            Me(Me.tableSignaturaDigital.TimeStampServerPasswordColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class SignaturaDigitalRowChangeEvent

@@ -410,62 +410,6 @@ Partial Public Class DsTarjetasPrepago
                 Me(Me.tableTarjetasPrepago.Fecha_CaducidadTarjetaAnonimaColumn) = value
             End Set
         End Property
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableTarjetasPrepago.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableTarjetasPrepago.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEstadoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago.EstadoColumn)
-        End Function
-
-        Public Sub SetEstadoNull()
-            Me(Me.tableTarjetasPrepago.EstadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_CargasNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago.Total_CargasColumn)
-        End Function
-
-        Public Sub SetTotal_CargasNull()
-            Me(Me.tableTarjetasPrepago.Total_CargasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_VentasNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago.Total_VentasColumn)
-        End Function
-
-        Public Sub SetTotal_VentasNull()
-            Me(Me.tableTarjetasPrepago.Total_VentasColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSaldoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago.SaldoColumn)
-        End Function
-
-        Public Sub SetSaldoNull()
-            Me(Me.tableTarjetasPrepago.SaldoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_CaducidadTarjetaAnonimaNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago.Fecha_CaducidadTarjetaAnonimaColumn)
-        End Function
-
-        Public Sub SetFecha_CaducidadTarjetaAnonimaNull()
-            Me(Me.tableTarjetasPrepago.Fecha_CaducidadTarjetaAnonimaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class TarjetasPrepagoRowChangeEvent
@@ -961,117 +905,17 @@ Partial Public Class DsTarjetasPrepago
             End Set
         End Property
 
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumeroNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.NumeroColumn)
-        End Function
-
-        Public Sub SetNumeroNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.NumeroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_MovimientoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.Codigo_MovimientoColumn)
-        End Function
-
-        Public Sub SetCodigo_MovimientoNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.Codigo_MovimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.Tipo_DocumentoColumn)
-        End Function
-
-        Public Sub SetTipo_DocumentoNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.Tipo_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumero_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.Numero_DocumentoColumn)
-        End Function
-
-        Public Sub SetNumero_DocumentoNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.Numero_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTerminal_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.Terminal_DocumentoColumn)
-        End Function
-
-        Public Sub SetTerminal_DocumentoNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.Terminal_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.Fecha_DocumentoColumn)
-        End Function
-
-        Public Sub SetFecha_DocumentoNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.Fecha_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_EntradaNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.Importe_EntradaColumn)
-        End Function
-
-        Public Sub SetImporte_EntradaNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.Importe_EntradaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporte_SalidaNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.Importe_SalidaColumn)
-        End Function
-
-        Public Sub SetImporte_SalidaNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.Importe_SalidaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerie_DocumentoNull() As Boolean
-            Return Me.IsNull(Me.tableTarjetasPrepago_Movimientos.Serie_DocumentoColumn)
-        End Function
-
-        Public Sub SetSerie_DocumentoNull()
-            Me(Me.tableTarjetasPrepago_Movimientos.Serie_DocumentoColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class TarjetasPrepago_MovimientosRowChangeEvent

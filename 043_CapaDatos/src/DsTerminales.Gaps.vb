@@ -5369,50 +5369,6 @@ Partial Public Class DsTerminales
         Public Function IsTerminalNull() As Boolean
             Return Me.IsNull(Me.tableTerminalesSeries.TerminalColumn)
         End Function
-
-        Public Sub SetTerminalNull()
-            Me(Me.tableTerminalesSeries.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoMovimientoNull() As Boolean
-            Return Me.IsNull(Me.tableTerminalesSeries.TipoMovimientoColumn)
-        End Function
-
-        Public Sub SetTipoMovimientoNull()
-            Me(Me.tableTerminalesSeries.TipoMovimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSerieNull() As Boolean
-            Return Me.IsNull(Me.tableTerminalesSeries.SerieColumn)
-        End Function
-
-        Public Sub SetSerieNull()
-            Me(Me.tableTerminalesSeries.SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImpresoraNull() As Boolean
-            Return Me.IsNull(Me.tableTerminalesSeries.ImpresoraColumn)
-        End Function
-
-        Public Sub SetImpresoraNull()
-            Me(Me.tableTerminalesSeries.ImpresoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImpresoraComprobanteNull() As Boolean
-            Return Me.IsNull(Me.tableTerminalesSeries.ImpresoraComprobanteColumn)
-        End Function
-
-        Public Sub SetImpresoraComprobanteNull()
-            Me(Me.tableTerminalesSeries.ImpresoraComprobanteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImpresoraOpcionalNull() As Boolean
-            Return Me.IsNull(Me.tableTerminalesSeries.ImpresoraOpcionalColumn)
-        End Function
-
-        Public Sub SetImpresoraOpcionalNull()
-            Me(Me.tableTerminalesSeries.ImpresoraOpcionalColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class TerminalesSeriesRowChangeEvent
@@ -5775,32 +5731,6 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
-        Public Property Tramo1_Hora1() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tramo1_Hora1Column),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tramo1_Hora1' in table 'Terminales_HoraFeliz' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTerminales_HoraFeliz.Tramo1_Hora1Column) = value
-            End Set
-        End Property
-
-        Public Property Tramo1_Hora2() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tramo1_Hora2Column),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tramo1_Hora2' in table 'Terminales_HoraFeliz' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTerminales_HoraFeliz.Tramo1_Hora2Column) = value
-            End Set
-        End Property
-
         Public Property Tipo_Precio1() As String
             Get
                 Try 
@@ -5811,32 +5741,6 @@ Partial Public Class DsTerminales
             End Get
             Set
                 Me(Me.tableTerminales_HoraFeliz.Tipo_Precio1Column) = value
-            End Set
-        End Property
-
-        Public Property Tramo2_Hora1() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tramo2_Hora1Column),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tramo2_Hora1' in table 'Terminales_HoraFeliz' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTerminales_HoraFeliz.Tramo2_Hora1Column) = value
-            End Set
-        End Property
-
-        Public Property Tramo2_Hora2() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tramo2_Hora2Column),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tramo2_Hora2' in table 'Terminales_HoraFeliz' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTerminales_HoraFeliz.Tramo2_Hora2Column) = value
             End Set
         End Property
 
@@ -5853,32 +5757,6 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
-        Public Property Tramo3_Hora1() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tramo3_Hora1Column),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tramo3_Hora1' in table 'Terminales_HoraFeliz' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTerminales_HoraFeliz.Tramo3_Hora1Column) = value
-            End Set
-        End Property
-
-        Public Property Tramo3_Hora2() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tramo3_Hora2Column),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tramo3_Hora2' in table 'Terminales_HoraFeliz' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTerminales_HoraFeliz.Tramo3_Hora2Column) = value
-            End Set
-        End Property
-
         Public Property Tipo_Precio3() As String
             Get
                 Try 
@@ -5889,32 +5767,6 @@ Partial Public Class DsTerminales
             End Get
             Set
                 Me(Me.tableTerminales_HoraFeliz.Tipo_Precio3Column) = value
-            End Set
-        End Property
-
-        Public Property Tramo4_Hora1() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tramo4_Hora1Column),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tramo4_Hora1' in table 'Terminales_HoraFeliz' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTerminales_HoraFeliz.Tramo4_Hora1Column) = value
-            End Set
-        End Property
-
-        Public Property Tramo4_Hora2() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tramo4_Hora2Column),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tramo4_Hora2' in table 'Terminales_HoraFeliz' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTerminales_HoraFeliz.Tramo4_Hora2Column) = value
             End Set
         End Property
 
@@ -5931,125 +5783,9 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableTerminales_HoraFeliz.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableTerminales_HoraFeliz.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableTerminales_HoraFeliz.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableTerminales_HoraFeliz.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTramo1_Hora1Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tramo1_Hora1Column)
-        End Function
-
-        Public Sub SetTramo1_Hora1Null()
-            Me(Me.tableTerminales_HoraFeliz.Tramo1_Hora1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTramo1_Hora2Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tramo1_Hora2Column)
-        End Function
-
-        Public Sub SetTramo1_Hora2Null()
-            Me(Me.tableTerminales_HoraFeliz.Tramo1_Hora2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Precio1Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tipo_Precio1Column)
-        End Function
-
-        Public Sub SetTipo_Precio1Null()
-            Me(Me.tableTerminales_HoraFeliz.Tipo_Precio1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTramo2_Hora1Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tramo2_Hora1Column)
-        End Function
-
-        Public Sub SetTramo2_Hora1Null()
-            Me(Me.tableTerminales_HoraFeliz.Tramo2_Hora1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTramo2_Hora2Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tramo2_Hora2Column)
-        End Function
-
-        Public Sub SetTramo2_Hora2Null()
-            Me(Me.tableTerminales_HoraFeliz.Tramo2_Hora2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Precio2Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tipo_Precio2Column)
-        End Function
-
-        Public Sub SetTipo_Precio2Null()
-            Me(Me.tableTerminales_HoraFeliz.Tipo_Precio2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTramo3_Hora1Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tramo3_Hora1Column)
-        End Function
-
-        Public Sub SetTramo3_Hora1Null()
-            Me(Me.tableTerminales_HoraFeliz.Tramo3_Hora1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTramo3_Hora2Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tramo3_Hora2Column)
-        End Function
-
-        Public Sub SetTramo3_Hora2Null()
-            Me(Me.tableTerminales_HoraFeliz.Tramo3_Hora2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Precio3Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tipo_Precio3Column)
-        End Function
-
-        Public Sub SetTipo_Precio3Null()
-            Me(Me.tableTerminales_HoraFeliz.Tipo_Precio3Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTramo4_Hora1Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tramo4_Hora1Column)
-        End Function
-
-        Public Sub SetTramo4_Hora1Null()
-            Me(Me.tableTerminales_HoraFeliz.Tramo4_Hora1Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTramo4_Hora2Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tramo4_Hora2Column)
-        End Function
-
-        Public Sub SetTramo4_Hora2Null()
-            Me(Me.tableTerminales_HoraFeliz.Tramo4_Hora2Column) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipo_Precio4Null() As Boolean
-            Return Me.IsNull(Me.tableTerminales_HoraFeliz.Tipo_Precio4Column)
-        End Function
-
-        Public Sub SetTipo_Precio4Null()
-            Me(Me.tableTerminales_HoraFeliz.Tipo_Precio4Column) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Terminales_HoraFelizRowChangeEvent
@@ -6402,69 +6138,9 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_Impresoras_Auxiliares.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableTerminales_Impresoras_Auxiliares.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSalonNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_Impresoras_Auxiliares.SalonColumn)
-        End Function
-
-        Public Sub SetSalonNull()
-            Me(Me.tableTerminales_Impresoras_Auxiliares.SalonColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_Impresoras_Auxiliares.TipoColumn)
-        End Function
-
-        Public Sub SetTipoNull()
-            Me(Me.tableTerminales_Impresoras_Auxiliares.TipoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_Impresoras_Auxiliares.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableTerminales_Impresoras_Auxiliares.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableTerminales_Impresoras_Auxiliares.DescripcionColumn)
         End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableTerminales_Impresoras_Auxiliares.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ImpresoraNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_Impresoras_Auxiliares.Codigo_ImpresoraColumn)
-        End Function
-
-        Public Sub SetCodigo_ImpresoraNull()
-            Me(Me.tableTerminales_Impresoras_Auxiliares.Codigo_ImpresoraColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDisenoNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_Impresoras_Auxiliares.DisenoColumn)
-        End Function
-
-        Public Sub SetDisenoNull()
-            Me(Me.tableTerminales_Impresoras_Auxiliares.DisenoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRuta_Monitor_CocinaNull() As Boolean
-            Return Me.IsNull(Me.tableTerminales_Impresoras_Auxiliares.Ruta_Monitor_CocinaColumn)
-        End Function
-
-        Public Sub SetRuta_Monitor_CocinaNull()
-            Me(Me.tableTerminales_Impresoras_Auxiliares.Ruta_Monitor_CocinaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Terminales_Impresoras_AuxiliaresRowChangeEvent

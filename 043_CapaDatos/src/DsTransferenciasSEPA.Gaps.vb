@@ -415,19 +415,6 @@ Partial Public Class DsTransferenciasSEPA
             End Set
         End Property
 
-        Public Property Fecha_Ejecucion() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableTransferencias_Cabecera_SEPA.Fecha_EjecucionColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Ejecucion' in table 'Transferencias_Cabecera_SEPA' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTransferencias_Cabecera_SEPA.Fecha_EjecucionColumn) = value
-            End Set
-        End Property
-
         Public Property Nombre_Fichero() As String
             Get
                 Try 
@@ -480,19 +467,6 @@ Partial Public Class DsTransferenciasSEPA
             End Set
         End Property
 
-        Public Property Transferencia_Generada() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableTransferencias_Cabecera_SEPA.Transferencia_GeneradaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Transferencia_Generada' in table 'Transferencias_Cabecera_SEPA' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTransferencias_Cabecera_SEPA.Transferencia_GeneradaColumn) = value
-            End Set
-        End Property
-
         Public Property Identificacion_Mensaje() As String
             Get
                 Try 
@@ -505,94 +479,6 @@ Partial Public Class DsTransferenciasSEPA
                 Me(Me.tableTransferencias_Cabecera_SEPA.Identificacion_MensajeColumn) = value
             End Set
         End Property
-
-        Public Function IsNum_TransferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Num_TransferenciaColumn)
-        End Function
-
-        Public Sub SetNum_TransferenciaNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Num_TransferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMedio_PagoNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Medio_PagoColumn)
-        End Function
-
-        Public Sub SetMedio_PagoNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Medio_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDesc_Medio_PagoNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Desc_Medio_PagoColumn)
-        End Function
-
-        Public Sub SetDesc_Medio_PagoNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Desc_Medio_PagoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_Y_Hora_ConfeccionNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Fecha_Y_Hora_ConfeccionColumn)
-        End Function
-
-        Public Sub SetFecha_Y_Hora_ConfeccionNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Fecha_Y_Hora_ConfeccionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_EjecucionNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Fecha_EjecucionColumn)
-        End Function
-
-        Public Sub SetFecha_EjecucionNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Fecha_EjecucionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_FicheroNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Nombre_FicheroColumn)
-        End Function
-
-        Public Sub SetNombre_FicheroNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Nombre_FicheroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTransferencia_EmitidaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Transferencia_EmitidaColumn)
-        End Function
-
-        Public Sub SetTransferencia_EmitidaNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Transferencia_EmitidaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_Y_Hora_EmisionNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Fecha_Y_Hora_EmisionColumn)
-        End Function
-
-        Public Sub SetFecha_Y_Hora_EmisionNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Fecha_Y_Hora_EmisionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTotal_TransferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Total_TransferenciaColumn)
-        End Function
-
-        Public Sub SetTotal_TransferenciaNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Total_TransferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTransferencia_GeneradaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Transferencia_GeneradaColumn)
-        End Function
-
-        Public Sub SetTransferencia_GeneradaNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Transferencia_GeneradaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsIdentificacion_MensajeNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Cabecera_SEPA.Identificacion_MensajeColumn)
-        End Function
-
-        Public Sub SetIdentificacion_MensajeNull()
-            Me(Me.tableTransferencias_Cabecera_SEPA.Identificacion_MensajeColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Transferencias_Cabecera_SEPARowChangeEvent
@@ -1118,19 +1004,6 @@ Partial Public Class DsTransferenciasSEPA
             End Set
         End Property
 
-        Public Property Concepto_Transferencia() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTransferencias_Lineas_SEPA.Concepto_TransferenciaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Concepto_Transferencia' in table 'Transferencias_Lineas_SEPA' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTransferencias_Lineas_SEPA.Concepto_TransferenciaColumn) = value
-            End Set
-        End Property
-
         Public Property Apunte_Manual() As Boolean
             Get
                 Try 
@@ -1141,32 +1014,6 @@ Partial Public Class DsTransferenciasSEPA
             End Get
             Set
                 Me(Me.tableTransferencias_Lineas_SEPA.Apunte_ManualColumn) = value
-            End Set
-        End Property
-
-        Public Property Transferencia_Nomina() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableTransferencias_Lineas_SEPA.Transferencia_NominaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Transferencia_Nomina' in table 'Transferencias_Lineas_SEPA' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTransferencias_Lineas_SEPA.Transferencia_NominaColumn) = value
-            End Set
-        End Property
-
-        Public Property Origen_Transferencia() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableTransferencias_Lineas_SEPA.Origen_TransferenciaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Origen_Transferencia' in table 'Transferencias_Lineas_SEPA' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableTransferencias_Lineas_SEPA.Origen_TransferenciaColumn) = value
             End Set
         End Property
 
@@ -1183,149 +1030,9 @@ Partial Public Class DsTransferenciasSEPA
             End Set
         End Property
 
-        Public Function IsNum_TransferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Num_TransferenciaColumn)
-        End Function
-
-        Public Sub SetNum_TransferenciaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Num_TransferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_SerieNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Num_SerieColumn)
-        End Function
-
-        Public Sub SetNum_SerieNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Num_SerieColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_FacturaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Num_FacturaColumn)
-        End Function
-
-        Public Sub SetNum_FacturaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Num_FacturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFecha_FacturaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Fecha_FacturaColumn)
-        End Function
-
-        Public Sub SetFecha_FacturaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Fecha_FacturaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNum_ReciboNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Num_ReciboColumn)
-        End Function
-
-        Public Sub SetNum_ReciboNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Num_ReciboColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCodigo_ProveedorNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Codigo_ProveedorColumn)
-        End Function
-
-        Public Sub SetCodigo_ProveedorNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Codigo_ProveedorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNombre_ProveedorNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Nombre_ProveedorColumn)
-        End Function
-
-        Public Sub SetNombre_ProveedorNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Nombre_ProveedorColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCta_IBANNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Cta_IBANColumn)
-        End Function
-
-        Public Sub SetCta_IBANNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Cta_IBANColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCta_BancariaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Cta_BancariaColumn)
-        End Function
-
-        Public Sub SetCta_BancariaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Cta_BancariaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsBICNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.BICColumn)
-        End Function
-
-        Public Sub SetBICNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.BICColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsConcepto_TransferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Concepto_TransferenciaColumn)
-        End Function
-
-        Public Sub SetConcepto_TransferenciaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Concepto_TransferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsApunte_ManualNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Apunte_ManualColumn)
-        End Function
-
-        Public Sub SetApunte_ManualNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Apunte_ManualColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTransferencia_NominaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Transferencia_NominaColumn)
-        End Function
-
-        Public Sub SetTransferencia_NominaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Transferencia_NominaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOrigen_TransferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.Origen_TransferenciaColumn)
-        End Function
-
-        Public Sub SetOrigen_TransferenciaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.Origen_TransferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableTransferencias_Lineas_SEPA.ReferenciaColumn)
-        End Function
-
-        Public Sub SetReferenciaNull()
-            Me(Me.tableTransferencias_Lineas_SEPA.ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Transferencias_Lineas_SEPARowChangeEvent

@@ -622,19 +622,6 @@ Partial Public Class DsVisaHistorico
             End Set
         End Property
 
-        Public Property Movimiento() As Decimal
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.MovimientoColumn),Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Movimiento' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.MovimientoColumn) = value
-            End Set
-        End Property
-
         Public Property TipoOperacion() As Decimal
             Get
                 Try 
@@ -645,32 +632,6 @@ Partial Public Class DsVisaHistorico
             End Get
             Set
                 Me(Me.tableVisa_Historico.TipoOperacionColumn) = value
-            End Set
-        End Property
-
-        Public Property Comercio() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.ComercioColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comercio' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.ComercioColumn) = value
-            End Set
-        End Property
-
-        Public Property FechaTpv() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.FechaTpvColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'FechaTpv' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.FechaTpvColumn) = value
             End Set
         End Property
 
@@ -739,84 +700,6 @@ Partial Public Class DsVisaHistorico
             End Set
         End Property
 
-        Public Property PedirFirma() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.PedirFirmaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'PedirFirma' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.PedirFirmaColumn) = value
-            End Set
-        End Property
-
-        Public Property ModoAutorizacion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.ModoAutorizacionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ModoAutorizacion' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.ModoAutorizacionColumn) = value
-            End Set
-        End Property
-
-        Public Property ARC() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.ARCColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ARC' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.ARCColumn) = value
-            End Set
-        End Property
-
-        Public Property ModoEntrada() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.ModoEntradaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ModoEntrada' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.ModoEntradaColumn) = value
-            End Set
-        End Property
-
-        Public Property ModoVerificacion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.ModoVerificacionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'ModoVerificacion' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.ModoVerificacionColumn) = value
-            End Set
-        End Property
-
-        Public Property HCP() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.HCPColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'HCP' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.HCPColumn) = value
-            End Set
-        End Property
-
         Public Property Aplicacion() As String
             Get
                 Try 
@@ -827,19 +710,6 @@ Partial Public Class DsVisaHistorico
             End Get
             Set
                 Me(Me.tableVisa_Historico.AplicacionColumn) = value
-            End Set
-        End Property
-
-        Public Property EtiquetaAplicacion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.EtiquetaAplicacionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'EtiquetaAplicacion' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.EtiquetaAplicacionColumn) = value
             End Set
         End Property
 
@@ -869,19 +739,6 @@ Partial Public Class DsVisaHistorico
             End Set
         End Property
 
-        Public Property Devuelta() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.DevueltaColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Devuelta' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.DevueltaColumn) = value
-            End Set
-        End Property
-
         Public Property TipoPasarela() As Integer
             Get
                 Try 
@@ -892,19 +749,6 @@ Partial Public Class DsVisaHistorico
             End Get
             Set
                 Me(Me.tableVisa_Historico.TipoPasarelaColumn) = value
-            End Set
-        End Property
-
-        Public Property TipoTpvpc() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.TipoTpvpcColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoTpvpc' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.TipoTpvpcColumn) = value
             End Set
         End Property
 
@@ -947,84 +791,6 @@ Partial Public Class DsVisaHistorico
             End Set
         End Property
 
-        Public Property NumSerieTerminal() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.NumSerieTerminalColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumSerieTerminal' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.NumSerieTerminalColumn) = value
-            End Set
-        End Property
-
-        Public Property NomBanco() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.NomBancoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomBanco' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.NomBancoColumn) = value
-            End Set
-        End Property
-
-        Public Property NumSecuencia() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.NumSecuenciaColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumSecuencia' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.NumSecuenciaColumn) = value
-            End Set
-        End Property
-
-        Public Property Sesion() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.SesionColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sesion' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.SesionColumn) = value
-            End Set
-        End Property
-
-        Public Property AID() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.AIDColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'AID' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.AIDColumn) = value
-            End Set
-        End Property
-
-        Public Property Contactless() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.ContactlessColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Contactless' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.ContactlessColumn) = value
-            End Set
-        End Property
-
         Public Property RTSId() As String
             Get
                 Try 
@@ -1035,19 +801,6 @@ Partial Public Class DsVisaHistorico
             End Get
             Set
                 Me(Me.tableVisa_Historico.RTSIdColumn) = value
-            End Set
-        End Property
-
-        Public Property DCC() As Boolean
-            Get
-                Try 
-                    Return CType(Me(Me.tableVisa_Historico.DCCColumn),Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'DCC' in table 'Visa_Historico' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableVisa_Historico.DCCColumn) = value
             End Set
         End Property
 
@@ -1068,281 +821,9 @@ Partial Public Class DsVisaHistorico
             Return Me.IsNull(Me.tableVisa_Historico.TerminalColumn)
         End Function
 
-        Public Sub SetTerminalNull()
-            Me(Me.tableVisa_Historico.TerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsMovimientoNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.MovimientoColumn)
-        End Function
-
-        Public Sub SetMovimientoNull()
-            Me(Me.tableVisa_Historico.MovimientoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoOperacionNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.TipoOperacionColumn)
-        End Function
-
-        Public Sub SetTipoOperacionNull()
-            Me(Me.tableVisa_Historico.TipoOperacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsComercioNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ComercioColumn)
-        End Function
-
-        Public Sub SetComercioNull()
-            Me(Me.tableVisa_Historico.ComercioColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsFechaTpvNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.FechaTpvColumn)
-        End Function
-
-        Public Sub SetFechaTpvNull()
-            Me(Me.tableVisa_Historico.FechaTpvColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Function IsFechaNull() As Boolean
             Return Me.IsNull(Me.tableVisa_Historico.FechaColumn)
         End Function
-
-        Public Sub SetFechaNull()
-            Me(Me.tableVisa_Historico.FechaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAutorizacionNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.AutorizacionColumn)
-        End Function
-
-        Public Sub SetAutorizacionNull()
-            Me(Me.tableVisa_Historico.AutorizacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsOperacionNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.OperacionColumn)
-        End Function
-
-        Public Sub SetOperacionNull()
-            Me(Me.tableVisa_Historico.OperacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsImporteNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ImporteColumn)
-        End Function
-
-        Public Sub SetImporteNull()
-            Me(Me.tableVisa_Historico.ImporteColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTarjetaNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.TarjetaColumn)
-        End Function
-
-        Public Sub SetTarjetaNull()
-            Me(Me.tableVisa_Historico.TarjetaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsPedirFirmaNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.PedirFirmaColumn)
-        End Function
-
-        Public Sub SetPedirFirmaNull()
-            Me(Me.tableVisa_Historico.PedirFirmaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsModoAutorizacionNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ModoAutorizacionColumn)
-        End Function
-
-        Public Sub SetModoAutorizacionNull()
-            Me(Me.tableVisa_Historico.ModoAutorizacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsARCNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ARCColumn)
-        End Function
-
-        Public Sub SetARCNull()
-            Me(Me.tableVisa_Historico.ARCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsModoEntradaNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ModoEntradaColumn)
-        End Function
-
-        Public Sub SetModoEntradaNull()
-            Me(Me.tableVisa_Historico.ModoEntradaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsModoVerificacionNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ModoVerificacionColumn)
-        End Function
-
-        Public Sub SetModoVerificacionNull()
-            Me(Me.tableVisa_Historico.ModoVerificacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsHCPNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.HCPColumn)
-        End Function
-
-        Public Sub SetHCPNull()
-            Me(Me.tableVisa_Historico.HCPColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAplicacionNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.AplicacionColumn)
-        End Function
-
-        Public Sub SetAplicacionNull()
-            Me(Me.tableVisa_Historico.AplicacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEtiquetaAplicacionNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.EtiquetaAplicacionColumn)
-        End Function
-
-        Public Sub SetEtiquetaAplicacionNull()
-            Me(Me.tableVisa_Historico.EtiquetaAplicacionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReferenciaNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ReferenciaColumn)
-        End Function
-
-        Public Sub SetReferenciaNull()
-            Me(Me.tableVisa_Historico.ReferenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsEmpleadoNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.EmpleadoColumn)
-        End Function
-
-        Public Sub SetEmpleadoNull()
-            Me(Me.tableVisa_Historico.EmpleadoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDevueltaNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.DevueltaColumn)
-        End Function
-
-        Public Sub SetDevueltaNull()
-            Me(Me.tableVisa_Historico.DevueltaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoPasarelaNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.TipoPasarelaColumn)
-        End Function
-
-        Public Sub SetTipoPasarelaNull()
-            Me(Me.tableVisa_Historico.TipoPasarelaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTipoTpvpcNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.TipoTpvpcColumn)
-        End Function
-
-        Public Sub SetTipoTpvpcNull()
-            Me(Me.tableVisa_Historico.TipoTpvpcColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsTelefonoNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.TelefonoColumn)
-        End Function
-
-        Public Sub SetTelefonoNull()
-            Me(Me.tableVisa_Historico.TelefonoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsReferenciaDOCNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ReferenciaDOCColumn)
-        End Function
-
-        Public Sub SetReferenciaDOCNull()
-            Me(Me.tableVisa_Historico.ReferenciaDOCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsCentroNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.CentroColumn)
-        End Function
-
-        Public Sub SetCentroNull()
-            Me(Me.tableVisa_Historico.CentroColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumSerieTerminalNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.NumSerieTerminalColumn)
-        End Function
-
-        Public Sub SetNumSerieTerminalNull()
-            Me(Me.tableVisa_Historico.NumSerieTerminalColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNomBancoNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.NomBancoColumn)
-        End Function
-
-        Public Sub SetNomBancoNull()
-            Me(Me.tableVisa_Historico.NomBancoColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsNumSecuenciaNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.NumSecuenciaColumn)
-        End Function
-
-        Public Sub SetNumSecuenciaNull()
-            Me(Me.tableVisa_Historico.NumSecuenciaColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsSesionNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.SesionColumn)
-        End Function
-
-        Public Sub SetSesionNull()
-            Me(Me.tableVisa_Historico.SesionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsAIDNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.AIDColumn)
-        End Function
-
-        Public Sub SetAIDNull()
-            Me(Me.tableVisa_Historico.AIDColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsContactlessNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.ContactlessColumn)
-        End Function
-
-        Public Sub SetContactlessNull()
-            Me(Me.tableVisa_Historico.ContactlessColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsRTSIdNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.RTSIdColumn)
-        End Function
-
-        Public Sub SetRTSIdNull()
-            Me(Me.tableVisa_Historico.RTSIdColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsDCCNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.DCCColumn)
-        End Function
-
-        Public Sub SetDCCNull()
-            Me(Me.tableVisa_Historico.DCCColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Function IsLocalidadNull() As Boolean
-            Return Me.IsNull(Me.tableVisa_Historico.LocalidadColumn)
-        End Function
-
-        Public Sub SetLocalidadNull()
-            Me(Me.tableVisa_Historico.LocalidadColumn) = Global.System.Convert.DBNull
-        End Sub
     End Class
 
     Public Class Visa_HistoricoRowChangeEvent
