@@ -1,0 +1,92 @@
+// Stand-in for SQL Server (not the real product): the SQLite file that holds the database, made new
+// at start from the schema (db/TpvNet.sql), with the catalogue views the code's checks read.
+using System;
+using System.Collections.Generic;
+using System.IO;
+using System.Text;
+using System.Text.RegularExpressions;
+using Microsoft.Data.Sqlite;
+
+namespace SqlServerStandIn
+{
+    public class Database
+    {
+        public readonly Options Options;
+        volatile HashSet<string> _textColumns = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+        volatile HashSet<string> _otherColumns = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+        public Database(Options o) { Options = o; }
+
+        public string ConnectionString => new SqliteConnectionStringBuilder { DataSource = Options.DataFile, Mode = SqliteOpenMode.ReadWriteCreate, Pooling = false, DefaultTimeout = 30 }.ToString();
+
+        static readonly string[] Views =
+        {
+            "CREATE VIEW sysobjects AS SELECT name, rowid AS id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'K' END AS xtype, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'K' END AS type, 1 AS uid, 0 AS parent_obj FROM sqlite_master WHERE type IN ('table','view','trigger') AND name NOT LIKE 'sqlite_%'",
+            "CREATE VIEW syscolumns AS SELECT m.rowid AS id, p.name AS name, p.cid + 1 AS colid, p.type AS type FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view')",
+            "CREATE VIEW sys_objects AS SELECT name, rowid AS object_id, CASE type WHEN 'table' THEN 'U' WHEN 'view' THEN 'V' WHEN 'trigger' THEN 'TR' ELSE 'K' END AS type, CASE type WHEN 'table' THEN 'USER_TABLE' WHEN 'view' THEN 'VIEW' ELSE 'SQL_TRIGGER' END AS type_desc, 1 AS schema_id FROM sqlite_master WHERE type IN ('table','view','trigger') AND name NOT LIKE 'sqlite_%'",
+            "CREATE VIEW sys_tables AS SELECT name, rowid AS object_id, 'U' AS type, 1 AS schema_id FROM sqlite_master WHERE type = 'table' AND name NOT LIKE 'sqlite_%'",
+            "CREATE VIEW sys_views AS SELECT name, rowid AS object_id, 'V' AS type, 1 AS schema_id FROM sqlite_master WHERE type = 'view'",
+            "CREATE VIEW sys_columns AS SELECT m.rowid AS object_id, p.name AS name, p.cid + 1 AS column_id FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view')",
+            "CREATE VIEW sys_indexes AS SELECT m.tbl_name AS table_name, m.name AS name, m.rowid AS index_id, (SELECT rowid FROM sqlite_master t WHERE t.name = m.tbl_name AND t.type = 'table') AS object_id FROM sqlite_master m WHERE m.type = 'index'",
+            "CREATE VIEW INFORMATION_SCHEMA_TABLES AS SELECT '{db}' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%'",
+            "CREATE VIEW INFORMATION_SCHEMA_COLUMNS AS SELECT '{db}' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.dflt_value AS COLUMN_DEFAULT, CASE WHEN p.\"notnull\" THEN 'NO' ELSE 'YES' END AS IS_NULLABLE, lower(CASE WHEN instr(p.type, '(') > 0 THEN substr(p.type, 1, instr(p.type, '(') - 1) ELSE p.type END) AS DATA_TYPE, CASE WHEN instr(p.type, '(') > 0 AND lower(p.type) LIKE '%char%' THEN CAST(substr(p.type, instr(p.type, '(') + 1) AS INTEGER) END AS CHARACTER_MAXIMUM_LENGTH FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND m.name NOT LIKE 'sqlite_%'",
+        };
+
+        public void CreateNew()
+        {
+            Delete();
+            using (var c = new SqliteConnection(ConnectionString))
+            {
+                c.Open();
+                using (var cmd = c.CreateCommand()) { cmd.CommandText = "PRAGMA journal_mode=WAL"; cmd.ExecuteNonQuery(); }
+                foreach (var v in Views)
+                    using (var cmd = c.CreateCommand()) { cmd.CommandText = v.Replace("{db}", Options.Database); cmd.ExecuteNonQuery(); }
+            }
+            RefreshSchema();
+            if (Options.SchemaFile != null)
+            {
+                int errors = 0;
+                using (var e = new Engine(this, 1))
+                {
+                    foreach (var batch in Regex.Split(File.ReadAllText(Options.SchemaFile), @"^\s*GO\s*$", RegexOptions.Multiline | RegexOptions.IgnoreCase))
+                    {
+                        if (batch.Trim().Length == 0) continue;
+                        var w = new TokenWriter();
+                        string err = e.RunBatch(w, batch, new Dictionary<string, Param>(StringComparer.OrdinalIgnoreCase), false);
+                        if (err != null) { errors++; Console.Error.WriteLine("schema: " + err); }
+                    }
+                }
+                if (errors > 0) Console.Error.WriteLine("schema: " + errors + " statements failed");
+            }
+        }
+
+        public void Delete()
+        {
+            foreach (var f in new[] { Options.DataFile, Options.DataFile + "-wal", Options.DataFile + "-shm" })
+                try { if (File.Exists(f)) File.Delete(f); } catch { }
+        }
+
+        /// <summary>Which column names hold text, for '+' between strings.</summary>
+        public void RefreshSchema()
+        {
+            var text = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+            var other = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
+            using (var c = new SqliteConnection(ConnectionString))
+            {
+                c.Open();
+                using (var cmd = c.CreateCommand())
+                {
+                    cmd.CommandText = "SELECT p.name, p.type FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type = 'table'";
+                    using (var r = cmd.ExecuteReader())
+                        while (r.Read())
+                        {
+                            var ct = ColType.FromDeclared(r.IsDBNull(1) ? "" : r.GetString(1));
+                            if (ct != null && ct.IsText) text.Add(r.GetString(0)); else other.Add(r.GetString(0));
+                        }
+                }
+            }
+            _textColumns = text; _otherColumns = other;
+        }
+
+        public bool IsTextColumn(string name) => _textColumns.Contains(name) && !_otherColumns.Contains(name);
+    }
+}
