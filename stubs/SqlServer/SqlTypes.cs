@@ -214,7 +214,7 @@ namespace SqlServerStandIn
                 return DateTime.Parse(s, CultureInfo.InvariantCulture);
             }
             if (v is double d) return Epoch.AddDays(d);
-            if (v is long l) return Epoch.AddDays(l);
+            if (v is long l) return l >= 17530101 && l <= 99991231 ? DateTime.ParseExact(l.ToString(CultureInfo.InvariantCulture), "yyyyMMdd", CultureInfo.InvariantCulture) : Epoch.AddDays(l);
             throw new FormatException();
         }
 
