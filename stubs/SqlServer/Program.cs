@@ -42,8 +42,10 @@ namespace SqlServerStandIn
             listener.Start();
             Console.WriteLine("SQL Server stand-in listening on 127.0.0.1," + opt.Port + " (database " + opt.Database + ")");
             Console.Out.Flush();
-            AppDomain.CurrentDomain.ProcessExit += (s, e) => { try { listener.Stop(); } catch { } db.Delete(); };
-            Console.CancelKeyPress += (s, e) => { try { listener.Stop(); } catch { } db.Delete(); Environment.Exit(0); };
+            // stopped with SIGTERM/SIGINT: the database file goes with it
+            Action<System.Runtime.InteropServices.PosixSignalContext> stop = c => { try { listener.Stop(); } catch { } db.Delete(); Environment.Exit(0); };
+            using var term = System.Runtime.InteropServices.PosixSignalRegistration.Create(System.Runtime.InteropServices.PosixSignal.SIGTERM, stop);
+            using var intr = System.Runtime.InteropServices.PosixSignalRegistration.Create(System.Runtime.InteropServices.PosixSignal.SIGINT, stop);
             int spid = 50;
             while (true)
             {
