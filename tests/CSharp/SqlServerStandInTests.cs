@@ -17,8 +17,8 @@ namespace Backend.Tests
     /// </summary>
     public sealed class SqlServerStandInFixture : IDisposable
     {
-        public const string User = "tpvnet";
-        public const string Password = "StandIn.2024";
+        public const string User = "usuario";
+        public const string Password = "<password>";
         Process _server;
         public string ConnectionString { get; }
 
