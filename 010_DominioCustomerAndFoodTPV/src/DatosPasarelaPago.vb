@@ -13,6 +13,6 @@ Public Class DatosPasarelaPago
     ''' <summary>
     ''' Id de la forma de pago asociada en BDP, según mesas abiertas.
     ''' </summary>
-    Public Property IdFormaDePagoBDP As Long
+    Public Property IdFormaDePagoRENVEREL As Long
 
 End Class

@@ -82,7 +82,7 @@ Public Class FactoryDatosArranqueApp_VB
             }
 
             configurador.PasarelaPago = New DatosConfiguracionPasarelaPago With {
-                .IdFormaDePagoRENVEREL = datosTpv.Pasarela.IdFormaDePagoRENVEREL,
+                .IdFormaDePagoBDP = datosTpv.Pasarela.IdFormaDePagoRENVEREL,
                 .TipoPasarela = datosTpv.Pasarela.TipoPasarela
             }
             Return configurador
@@ -150,7 +150,7 @@ Public Class FactoryDatosArranqueApp_VB
                     .Url_WebEstablecimiento = datosNube.Establecimiento.Url_WebEstablecimiento
                 }
                 .Pasarela = New DatosPasarelaPago With {
-                    .IdFormaDePagoRENVEREL = datosNube.PasarelaPago.IdFormaDePagoRENVEREL,
+                    .IdFormaDePagoRENVEREL = datosNube.PasarelaPago.IdFormaDePagoBDP,
                     .TipoPasarela = datosNube.PasarelaPago.TipoPasarela
                 }
             End With
@@ -191,7 +191,7 @@ Public Class FactoryDatosArranqueApp_VB
                 }
 
             retorno.PasarelaPago = New DatosConfiguracionPasarelaPago With {
-                .IdFormaDePagoRENVEREL = 1,
+                .IdFormaDePagoBDP = 1,
                 .TipoPasarela = WebLink_Comandos_InOut.EnumPaymentGatewayType.PayPal
             }
 

@@ -116,7 +116,7 @@ Partial Public Class FactoryDatosCarta_VB
 
         ' Only articles whose CodigoDepartamento equals this department's code are placed here, in
         ' the order of Articulos. The whole list is scanned once per department.
-        For Each Articulo As DatosTPV.DatosArticulo In Articulos.Where(Function(Articulo2) Articulo2.CodigoDepartamento = departamento.Codigo)
+        For Each Articulo As DatosTPV.DatosArticulo In Articulos.Where(Function(Articulo2) Articulo2.Codigo_Departamento = departamento.Codigo)
 
             ' Reset so an entity from the previous article can never be reused.
             ResultadoEntidadCarta = Nothing
@@ -125,7 +125,7 @@ Partial Public Class FactoryDatosCarta_VB
             ' built as plain dishes.
             If (Articulo.Menu > 0) Then
 
-                Dim MenuTPV As DatosTPV.DatosMenu = Menus.FirstOrDefault(Function(Menuarticulo) Menuarticulo.Menu = Articulo.Menu)
+                Dim MenuTPV As DatosTPV.DatosMenu = Menus.FirstOrDefault(Function(Menuarticulo) Menuarticulo.Codigo = Articulo.Menu)
 
                 ' An article pointing to a menu that isn't in Menus is left out of the tree
                 ' entirely, not added as a plain dish.
@@ -313,6 +313,37 @@ Partial Public Class FactoryDatosCarta_VB
         End Function
 
         Private Shared _datosTest As Almacenamiento.Estructuras.EstructuraConfiguracionCarta
+
+        ''' <summary>
+        ''' Builds the test menu once: a department node holding one article with the appetizer
+        ''' supplement profile.
+        ''' </summary>
+        Private Shared Function _dameEstructuraConfiguracionCarta() As Almacenamiento.Estructuras.EstructuraConfiguracionCarta
+
+            If _datosTest Is Nothing Then
+
+                Dim articulo As New Almacenamiento.Entidades.Carta.DatosConfiguracionArticulo With {
+                    .Codigo = 1,
+                    .Nombre = "Cerveza",
+                    .Precio = 2.5,
+                    .PerfilAgrupacionesSuplementos = New Almacenamiento.Entidades.Carta.DatosConfiguracionPerfilAgrupacionesSuplementos,
+                    .PerfilAgrupacionesComentarios = New Almacenamiento.Entidades.Carta.DatosConfiguracionPerfilAgrupacionesComentarios
+                }
+                articulo.PerfilAgrupacionesSuplementos.Suplementos.Add(_damePerfilSuplementosAperitivos())
+
+                Dim departamento As New Almacenamiento.Entidades.Carta.DatosConfiguracionNodoDeCarta With {
+                    .Entidad = New Almacenamiento.Entidades.Carta.DatosConfiguracionDepartamento With {.Codigo = "1", .Nombre = "Bebidas"}
+                }
+                departamento.Subnodos.Add(New Almacenamiento.Entidades.Carta.DatosConfiguracionNodoDeCarta With {.Entidad = articulo})
+
+                _datosTest = New Almacenamiento.Estructuras.EstructuraConfiguracionCarta
+                _datosTest.DatosConfiguracionCarta.DatosNodos.Add(departamento)
+
+            End If
+
+            Return _datosTest
+
+        End Function
 
 #End Region
 

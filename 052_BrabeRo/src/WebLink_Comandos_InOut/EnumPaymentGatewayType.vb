@@ -9,6 +9,8 @@ Public Enum EnumPaymentGatewayType
   RedSys = 1
   Ecopaynet = 2
   MultiSafePay = 3
+  ' The gateway that 010_DominioCustomerAndFoodTPV's test settings name.
+  PayPal = 4
 
 End Enum
 End Namespace
