@@ -8,7 +8,7 @@ Public Class FormServidorBloqueos
     'Objeto WCF En Memoria
     Private ObjetoWCF As New Bloqueo
     Private _GestorServicios As ClsGestorServiciosWCFEnPuerto
-    Private _WsServidor As BdpWebSocketServer
+    Private _WsServidor As RenverelWebSocketServer
     Private _ConfigPuertos As ClsConfigBloqueos
 
 
@@ -46,7 +46,7 @@ Public Class FormServidorBloqueos
         ' Creating a Websocket Server on the broadcast port
         Try
             If _ConfigPuertos.PuertoBroadcast > 0 Then
-                _WsServidor = New BdpWebSocketServer(_ConfigPuertos.PuertoBroadcast)
+                _WsServidor = New RenverelWebSocketServer(_ConfigPuertos.PuertoBroadcast)
 
                 Dim ret As String = ""
 

@@ -2,10 +2,10 @@ Imports QualaVik
 
 Public Class FormVisorBloqueos
     Implements ILogWebSockets
-    Private mServidorBroadcast As BdpWebSocketServer
+    Private mServidorBroadcast As RenverelWebSocketServer
 
 
-    Public Sub Mostrar(ObjetoWCF As Bloqueo, ServidorBroadcast As BdpWebSocketServer)
+    Public Sub Mostrar(ObjetoWCF As Bloqueo, ServidorBroadcast As RenverelWebSocketServer)
         mServidorBroadcast = ServidorBroadcast
         mServidorBroadcast.SetLogger(Me)
         Me.BloqueosBindingSource.DataSource = ObjetoWCF.DsBloqueosyUsuariosMemoria
