@@ -28,5 +28,14 @@ Namespace ROOT.CIMV2
                 Return CType(curObj("ExecutablePath"), String)
             End Get
         End Property
+
+        ' Ends the process (WMI method Win32_Process.Terminate); returns the method's ReturnValue, 0 when it ended.
+        Public Function Terminate(ByVal Reason As UInteger) As UInteger
+            Dim WmiObject = CType(curObj, System.Management.ManagementObject)
+            Dim inParams As System.Management.ManagementBaseObject = WmiObject.GetMethodParameters("Terminate")
+            inParams("Reason") = Reason
+            Dim outParams As System.Management.ManagementBaseObject = WmiObject.InvokeMethod("Terminate", inParams, Nothing)
+            Return System.Convert.ToUInt32(outParams.Properties("ReturnValue").Value)
+        End Function
     End Class
 End Namespace
