@@ -179,6 +179,13 @@ Public Module InfoOS
 
 
     ''' <summary>
+    ''' Si WMI responde: una consulta de Win32_OperatingSystem devuelve su fila.
+    ''' </summary>
+    Public Function TestWMI() As Boolean
+        Return ListaManagementObject("root\CIMV2", "Select * From Win32_OperatingSystem").Count > 0
+    End Function
+
+    ''' <summary>
     ''' The first successful query is cached for the life of the process. If WMI returns no row the
     ''' cache stays Nothing, the query is repeated on the next call, and the caller's member access
     ''' throws into its own Catch.

@@ -1,6 +1,6 @@
 Imports System.Management
 Public Module InfoWMI
-    Public Function ServicioWmiActivo(ByRef Existe As Boolean) As Boolean
+    Public Function ServicioWmiActivo(Optional ByRef Existe As Boolean = False) As Boolean
         Return InfoWindowsServices.EstadoDelServicio("Winmgmt", Existe) = ServiceProcess.ServiceControllerStatus.Running
     End Function
     ''' <summary>
