@@ -7,6 +7,7 @@ Public Class SII_Factory
     ''' the 1 hosts.
     ''' </summary>
     Public Shared Function GetServiceEndpoint(ModoPruebas As Boolean, TipoCertificado As SII_Convertir.TipoCertificadoDigital) As EndpointAddress
+        If My.Settings.SII_UrlServicio <> "" Then Return New EndpointAddress(My.Settings.SII_UrlServicio)
         If ModoPruebas Then
             Select Case TipoCertificado
                 Case SII_Convertir.TipoCertificadoDigital.Normal
