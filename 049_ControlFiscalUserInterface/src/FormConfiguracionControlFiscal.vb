@@ -114,7 +114,7 @@ Public Class FormConfiguracionControlFiscal
     End Sub
 
     Private Sub InicializaControles()
-        If _Config.Status = EntityStatus.Nuevo Then
+        If _Config.Status = EntityStatus.Created Then
             _ValorDefectoComboRegimenFiscal = False
             _ValorDefectoComboPlataformaFiscal = False
             _ValorDefectoIdentificadorDispositivo = False
@@ -191,7 +191,7 @@ Public Class FormConfiguracionControlFiscal
         If _ValorDefectoComboRegimenFiscal Then
             'Si esta usando un valor por defecto, asigna el primero
             Try
-                _Config.RegimenIVA = EnumeracionesFiscales.TipoRegimenIVA.ModuloREDSyA
+                _Config.RegimenIVA = EnumeracionesFiscales.TipoRegimenIVA.T999_NoSeleccionado
                 Me.ComboPresentadorRegimenIVA.SelectedValue = _Config.RegimenIVA
                 _ValorDefectoComboRegimenFiscal = False
             Catch ex As Exception

@@ -143,7 +143,7 @@ Public Class FormConfiguracionControlFiscalConLROE
         If _Config.LROE_FechaInicial = Nothing _
             OrElse _Config.LROE_FechaInicial = DateTime.MaxValue Then
             _Config.LROE_FechaInicial = Date.Today
-            _Config.LROE_Modo = EnumeracionesFiscales.ModoLROE.LROE_Automatico
+            _Config.LROE_Modo = EnumeracionesFiscales.ModoLROE.Produccion_AlCierre
         End If
 
         ' This runs after the date and mode are settled because PlataformaMigrada takes both. A
@@ -523,11 +523,11 @@ Public Class FormConfiguracionControlFiscalConLROE
     ''' AsignaPlataformaFiscal so its certificates and devices are reloaded.
     ''' </summary>
     Private Sub SincronizaComboPlataformaFiscal()
-        If _Config.Plataforma = EnumeracionesFiscales.PlataformaFiscalID.PF_NINGUNA Then
+        If _Config.Plataforma = EnumeracionesFiscales.PlataformaFiscalID.NoAsignada Then
             _ValorDefectoComboPlataformaFiscal = True
         End If
         If Not _ValorDefectoComboPlataformaFiscal Then
-            If _Config.Plataforma <> EnumeracionesFiscales.PlataformaFiscalID.PF_NINGUNA Then
+            If _Config.Plataforma <> EnumeracionesFiscales.PlataformaFiscalID.NoAsignada Then
                 Try
                     Me.ComboPlataformaFiscal.SelectedValue = _Config.Plataforma
                     AsignaPlataformaFiscal(_Config.Plataforma)
@@ -558,7 +558,7 @@ Public Class FormConfiguracionControlFiscalConLROE
     Private Sub AsignaPlataformaFiscal(ByVal Valor As EnumeracionesFiscales.PlataformaFiscalID)
         _Config.Plataforma = Valor
         Dim Plataforma As PlataformaFiscal = Nothing
-        If Valor <> EnumeracionesFiscales.PlataformaFiscalID.PF_NINGUNA Then
+        If Valor <> EnumeracionesFiscales.PlataformaFiscalID.NoAsignada Then
             Plataforma = ControlFiscal.PlataformaFiscal.Factory(Valor, _Config.LROE_Modo, _Config.LROE_FechaInicial)
         End If
         InicializaInfoCertificados(Plataforma)

@@ -384,7 +384,7 @@ Public Class FormConfiguracionControlFiscalMultiempresa
 
         ' A new entry or an Uknown regime gets RegimenGeneral and counts as an edit, and so does a
         ' value the combo refuses.
-        If _Config.RegimenIVA = EnumeracionesFiscales.TipoRegimenIVA.Uknown Then Me._ValorDefectoComboRegimenFiscal = True
+        If _Config.RegimenIVA = EnumeracionesFiscales.TipoRegimenIVA.T999_NoSeleccionado Then Me._ValorDefectoComboRegimenFiscal = True
 
         If Me._ValorDefectoComboRegimenFiscal = False Then
             Try
@@ -397,7 +397,7 @@ Public Class FormConfiguracionControlFiscalMultiempresa
 
         If Me._ValorDefectoComboRegimenFiscal = True Then
             Try
-                _Config.RegimenIVA = EnumeracionesFiscales.TipoRegimenIVA.RegimenGeneral
+                _Config.RegimenIVA = EnumeracionesFiscales.TipoRegimenIVA.T01_RegimenGeneral
                 Me.ComboPresentadorRegimenIVA.SelectedValue = _Config.RegimenIVA
                 Me._ValorDefectoComboRegimenFiscal = False
             Catch ex As Exception
@@ -435,9 +435,9 @@ Public Class FormConfiguracionControlFiscalMultiempresa
     Private Sub SincronizaComboPlataformaFiscal()
 
         ' A new entry or a Desconocida platform gets the value from GetPlataformasMasReciente.
-        If _Config.Plataforma = EnumeracionesFiscales.PlataformaFiscalID.Desconocida Then Me._ValorDefectoComboPlataformaFiscal = True
+        If _Config.Plataforma = EnumeracionesFiscales.PlataformaFiscalID.NoAsignada Then Me._ValorDefectoComboPlataformaFiscal = True
 
-        If Me._ValorDefectoComboPlataformaFiscal = False AndAlso Not _Config.Plataforma = EnumeracionesFiscales.PlataformaFiscalID.Desconocida Then
+        If Me._ValorDefectoComboPlataformaFiscal = False AndAlso Not _Config.Plataforma = EnumeracionesFiscales.PlataformaFiscalID.NoAsignada Then
             Try
                 Me.ComboPlataformaFiscal.SelectedValue = _Config.Plataforma
                 Me.AsignaPlataformaFiscal(_Config.Plataforma)
@@ -473,8 +473,8 @@ Public Class FormConfiguracionControlFiscalMultiempresa
         _Config.Plataforma = Valor
         Dim Plataforma As PlataformaFiscal = Nothing
 
-        If Not Valor = EnumeracionesFiscales.PlataformaFiscalID.Desconocida Then
-            Plataforma = PlataformaFiscal.Factory(Valor, EnumeracionesFiscales.ModoLROE.Ninguno, New Date(2100, 1, 1))
+        If Not Valor = EnumeracionesFiscales.PlataformaFiscalID.NoAsignada Then
+            Plataforma = PlataformaFiscal.Factory(Valor, EnumeracionesFiscales.ModoLROE.Pruebas_Manual, New Date(2100, 1, 1))
         End If
         InicializaInfoCertificados(Plataforma)
         SincronizaVisualizacionCertificado()

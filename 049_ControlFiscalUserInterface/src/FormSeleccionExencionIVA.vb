@@ -38,11 +38,11 @@ Public Class FormSeleccionExencionIVA
         If infoConfiguracionIVA.PorcentajeIVA <> 0D Then
             ' A nonzero rate only offers subject, non-exempt operations. A zero rate offers all
             ' three modes in this order, which fixes the row order.
-            AddCamposSeleccionModoOperacionIVA(_ListaFiltada, EnumeracionesFiscales.ModoOperacionIVA.OPERACION_SUJETA_Y_NO_EXENTA)
+            AddCamposSeleccionModoOperacionIVA(_ListaFiltada, EnumeracionesFiscales.ModoOperacionIVA.SujetaNoExenta)
         Else
-            AddCamposSeleccionModoOperacionIVA(_ListaFiltada, EnumeracionesFiscales.ModoOperacionIVA.OPERACION_NO_SUJETA)
-            AddCamposSeleccionModoOperacionIVA(_ListaFiltada, EnumeracionesFiscales.ModoOperacionIVA.OPERACION_SUJETA_Y_NO_EXENTA)
-            AddCamposSeleccionModoOperacionIVA(_ListaFiltada, EnumeracionesFiscales.ModoOperacionIVA.OPERACION_SUJETA_Y_EXENTA)
+            AddCamposSeleccionModoOperacionIVA(_ListaFiltada, EnumeracionesFiscales.ModoOperacionIVA.NoSujeta)
+            AddCamposSeleccionModoOperacionIVA(_ListaFiltada, EnumeracionesFiscales.ModoOperacionIVA.SujetaNoExenta)
+            AddCamposSeleccionModoOperacionIVA(_ListaFiltada, EnumeracionesFiscales.ModoOperacionIVA.SujetaExenta)
         End If
 
         If _ListaFiltada.Count = 0 Then

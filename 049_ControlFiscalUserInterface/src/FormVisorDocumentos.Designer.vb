@@ -139,7 +139,7 @@ Partial Class FormVisorDocumentos
         '
         'ResultadoFirmaEntityBindingSource
         '
-        Me.ResultadoFirmaEntityBindingSource.DataSource = GetType(ControlFiscal.ResultadoFirmaData)
+        Me.ResultadoFirmaEntityBindingSource.DataSource = GetType(ControlFiscal.UserInterface.ResultadoFirmaData)
         '
         'WebBrowser1
         '

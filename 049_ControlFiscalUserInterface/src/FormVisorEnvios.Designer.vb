@@ -185,7 +185,7 @@ Partial Class FormVisorEnvios
         '
         'ResultadoFirmaEntityBindingSource
         '
-        Me.ResultadoFirmaEntityBindingSource.DataSource = GetType(ControlFiscal.ResultadoFirmaData)
+        Me.ResultadoFirmaEntityBindingSource.DataSource = GetType(ControlFiscal.UserInterface.ResultadoFirmaData)
         '
         'ComboBoxSerie
         '

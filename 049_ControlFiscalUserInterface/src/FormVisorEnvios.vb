@@ -119,10 +119,10 @@ Public Class FormVisorEnvios
                     e.Value = EnumeracionesFiscales.DescripcionEstadoFactura(ResultadoFirma.EstadoFacturaWeb)
 
                     Select Case ResultadoFirma.EstadoFacturaWeb
-                        Case EnumeracionesFiscales.TipoEstadoFactura.Correcta
+                        Case EnumeracionesFiscales.TipoEstadoFactura.Correcto
                             e.CellStyle.ForeColor = Color.WhiteSmoke
                             e.CellStyle.BackColor = Color.DarkGreen
-                        Case EnumeracionesFiscales.TipoEstadoFactura.Erroneo
+                        Case EnumeracionesFiscales.TipoEstadoFactura.Incorrecto
                             e.CellStyle.ForeColor = Color.LightYellow
                             e.CellStyle.BackColor = Color.DarkRed
                         Case EnumeracionesFiscales.TipoEstadoFactura.SinCertificado
@@ -167,7 +167,7 @@ Public Class FormVisorEnvios
 
         ' The empty series and the state filter ignore the combo and the calendar. The next series
         ' or date change puts the Cargar filter back.
-        ListaResultadosEnMemoria = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.Pendiente})
+        ListaResultadosEnMemoria = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.SinVerificar})
 
         ResultadoFirmaEntityBindingSource.DataSource = ListaResultadosEnMemoria
 
@@ -182,7 +182,7 @@ Public Class FormVisorEnvios
 
         ' Only SinCertificado and Erroneo are fetched, although the grid also colours SinSede red.
         ListaResultadosEnMemoria = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.SinCertificado,
-                                                                    EnumeracionesFiscales.TipoEstadoFactura.Erroneo})
+                                                                    EnumeracionesFiscales.TipoEstadoFactura.Incorrecto})
 
         ResultadoFirmaEntityBindingSource.DataSource = ListaResultadosEnMemoria
 
@@ -198,10 +198,10 @@ Public Class FormVisorEnvios
     Private Sub btnReiniciarEstadoCorrecto_Click(sender As Object, e As EventArgs) Handles btnReinicioCorrectos.Click
         For Each RF In ListaResultadosEnMemoria
 
-            If RF.EstadoFacturaWeb <> EnumeracionesFiscales.TipoEstadoFactura.Correcta Then Continue For
+            If RF.EstadoFacturaWeb <> EnumeracionesFiscales.TipoEstadoFactura.Correcto Then Continue For
 
             RF.InfoEpigrafes = Nothing
-            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Pendiente
+            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.SinVerificar
             Dim exito As Boolean = BaseDatos.ResultadoFirmaSet(RF)
 
         Next
@@ -221,7 +221,7 @@ Public Class FormVisorEnvios
             If RF.Fecha.Year < 2023 Then Continue For
 
             RF.InfoEpigrafes = Nothing
-            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Pendiente
+            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.SinVerificar
             Dim actualizado = BaseDatos.ResultadoFirmaSet(RF)
 
         Next
@@ -232,7 +232,7 @@ Public Class FormVisorEnvios
     ''' requeued.
     ''' </summary>
     Private Sub btnReiniciarEstadoEnvioEpigrafes_Click(sender As Object, e As EventArgs) Handles btnReiniciarEstadoEnvioEpigrafes.Click
-        Dim listaEnviosConError = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.Erroneo})
+        Dim listaEnviosConError = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.Incorrecto})
         Dim MensajeErrorBuscado = "B4_2000080"
 
         For Each RF In listaEnviosConError
@@ -240,7 +240,7 @@ Public Class FormVisorEnvios
             If Not RF.MensajeWeb.Contains(MensajeErrorBuscado) Then Continue For
 
             RF.InfoEpigrafes = Nothing
-            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Pendiente
+            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.SinVerificar
             Dim actualizado = BaseDatos.ResultadoFirmaSet(RF)
         Next
 
@@ -251,7 +251,7 @@ Public Class FormVisorEnvios
     ''' Invoices dated after today stay Erroneo and are counted as ignored.
     ''' </summary>
     Private Sub btnReiniciarEstadoEnvioFecha_Click(sender As Object, e As EventArgs) Handles btnReiniciarEstadoEnvioFecha.Click
-        Dim listaEnviosConError = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.Erroneo})
+        Dim listaEnviosConError = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.Incorrecto})
         Dim MensajeErrorBuscado = "004-"
         Dim cont_pendientes, cont_ignorados As Integer
 
@@ -263,7 +263,7 @@ Public Class FormVisorEnvios
                 cont_ignorados += 1
             Else
                 cont_pendientes += 1
-                RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Pendiente
+                RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.SinVerificar
                 Dim actualizado = BaseDatos.ResultadoFirmaSet(RF)
             End If
 
@@ -416,7 +416,7 @@ Public Class FormVisorEnvios
     End Sub
 
     Private Sub btnReiniciarErrorEnvioPorCertificado_Click(sender As Object, e As EventArgs) Handles btnReiniciarErrorEnvioPorCertificado.Click
-        Dim listaEnviosConError = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.Erroneo})
+        Dim listaEnviosConError = BaseDatos.ResultadoFirmaGetLista("", New EnumeracionesFiscales.TipoEstadoFactura() {EnumeracionesFiscales.TipoEstadoFactura.Incorrecto})
         ' Matched as a substring anywhere in the message, across all series and dates.
         Dim MensajeErrorCertificadoRemitenteFiltrar = "001-Certificado remitente"
 
@@ -425,7 +425,7 @@ Public Class FormVisorEnvios
             If Not RF.MensajeWeb.Contains(MensajeErrorCertificadoRemitenteFiltrar) Then Continue For
 
             RF.InfoEpigrafes = Nothing
-            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Pendiente
+            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.SinVerificar
             Dim actualizado = BaseDatos.ResultadoFirmaSet(RF)
 
         Next
@@ -485,7 +485,7 @@ Public Class FormVisorEnvios
             If RF.Fecha < fecha_ini_desbloqueada Then Continue For
 
             RF.InfoEpigrafes = Nothing
-            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Pendiente
+            RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.SinVerificar
             Dim actualizado = BaseDatos.ResultadoFirmaSet(RF)
             cont += 1
 
@@ -552,7 +552,7 @@ Public Class FormVisorEnvios
     ''' Sets Pendiente whatever the previous state was, and keeps InfoEpigrafes.
     ''' </summary>
     Private Sub MarcarComoNoLeido(RF As IResultadoFirmaEntity)
-        RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Pendiente
+        RF.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.SinVerificar
         Dim actualizado = BaseDatos.ResultadoFirmaSet(RF)
     End Sub
 
@@ -593,7 +593,7 @@ Public Class FormVisorEnvios
                 Dim nserie = Resultado.Item1
                 Dim nnumero = Resultado.Item2
                 Dim terminal = Resultado.Item3
-                Dim RES = Generar_XML_emergencia.GenerarXML(nserie, nnumero, terminal, BaseDatos, ListaConfig)
+                Dim RES = Generar_XML_emergencia.GenerarXML(terminal, nserie, nnumero, BaseDatos, ListaConfig)
 
                 If RES = "" Then
                     MessageBox.Show(Me, "PROCESO FINALIZADO", "¡ATENCIÓN!", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -613,7 +613,7 @@ Public Class FormVisorEnvios
         ' whole selection.
         Dim infoG = ListaConfig.InfoGlobal(ListaResultadosEnMemoria.ToList()(0).Terminal)
 
-        If infoG.PlataformaFiscal.Zona = EnumeracionesFiscales.ZonaAplicacion.ClavePublica Then
+        If infoG.PlataformaFiscal.Zona = EnumeracionesFiscales.ZonaAplicacion.Bizkaia Then
             MessageBox.Show(Me, $"ESTA OPCIÓN NO ESTÁ DISPONIBLE EN BIZKAIA", "¡ATENCIÓN!", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
@@ -650,14 +650,14 @@ Public Class FormVisorEnvios
             Dim ResultadoFirma = LocalizaResultadoFirma(SerieX, NumeroX)
             If ResultadoFirma Is Nothing Then Continue For
 
-            If ResultadoFirma.EstadoFacturaWeb <> EnumeracionesFiscales.TipoEstadoFactura.Correcta Then
+            If ResultadoFirma.EstadoFacturaWeb <> EnumeracionesFiscales.TipoEstadoFactura.Correcto Then
                 'Ignorar este caso
                 Continue For
             End If
 
             ' The state changes only on the in-memory object. This handler does not call
             ' ResultadoFirmaSet. Rows that are not Correcta are skipped and never reach Corregir.
-            ResultadoFirma.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Erroneo
+            ResultadoFirma.EstadoFacturaWeb = EnumeracionesFiscales.TipoEstadoFactura.Incorrecto
             ListaPendientes.Add(ResultadoFirma)
 
         Next

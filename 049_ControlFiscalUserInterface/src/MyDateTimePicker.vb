@@ -1,6 +1,6 @@
 ' A control that the configuration screen's designer names but the files do not hold, written
 ' from the designer's use of it: a date picker with a back colour for its disabled state and an
-' image.
+' image and a text colour.
 
 Public Class MyDateTimePicker
     Inherits System.Windows.Forms.DateTimePicker
@@ -11,6 +11,16 @@ Public Class MyDateTimePicker
     Public Property BackDisabledColor As System.Drawing.Color = System.Drawing.SystemColors.Control
 
     Public Property Image As System.Drawing.Image
+
+    ''' <summary>Colour of the date text.</summary>
+    Public Property TextColor As System.Drawing.Color
+        Get
+            Return Me.ForeColor
+        End Get
+        Set(value As System.Drawing.Color)
+            Me.ForeColor = value
+        End Set
+    End Property
 
     Protected Overrides Sub OnEnabledChanged(e As EventArgs)
         If Me.Enabled Then

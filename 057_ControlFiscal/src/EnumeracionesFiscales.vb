@@ -578,6 +578,14 @@ Public Module EnumeracionesFiscales
         ''' </summary>
         <ProtoEnum()> Ignorable
 
+        ''' <summary>
+        ''' States the submissions viewer shows and filters by: no signing certificate, no tax
+        ''' office (sede) for the platform, and a batch not yet sent to the LROE.
+        ''' </summary>
+        <ProtoEnum()> SinCertificado
+        <ProtoEnum()> SinSede
+        <ProtoEnum()> LoteSinLROE
+
     End Enum
 
     Public Enum TipoRespuestaWeb
