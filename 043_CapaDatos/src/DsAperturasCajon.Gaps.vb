@@ -202,7 +202,7 @@ Partial Public Class DsAperturasCajon
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddAperturasCajonRow(ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Linea As Decimal, ByVal Turno As Decimal, ByVal Hora As Date, ByVal Empleado As Decimal, ByVal Origen As Integer) As AperturasCajonRow
+        Public Overloads Function AddAperturasCajonRow(ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Linea As Decimal, ByVal Turno As Decimal, ByVal Hora As Date, ByVal Empleado As Decimal, ByVal Origen As Decimal) As AperturasCajonRow
             Dim rowAperturasCajonRow As AperturasCajonRow = CType(Me.NewRow,AperturasCajonRow)
             Dim columnValuesArray() As Object = New Object() {Terminal, Fecha, Linea, Turno, Hora, Empleado, Origen}
             rowAperturasCajonRow.ItemArray = columnValuesArray
@@ -247,7 +247,7 @@ Partial Public Class DsAperturasCajon
             MyBase.Columns.Add(Me.columnHora)
             Me.columnEmpleado = New Global.System.Data.DataColumn("Empleado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEmpleado)
-            Me.columnOrigen = New Global.System.Data.DataColumn("Origen", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOrigen = New Global.System.Data.DataColumn("Origen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOrigen)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha, Me.columnLinea, Me.columnTerminal}, true))
             Me.columnFecha.AllowDBNull = false
@@ -380,10 +380,10 @@ Partial Public Class DsAperturasCajon
             End Set
         End Property
 
-        Public Property Origen() As Integer
+        Public Property Origen() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableAperturasCajon.OrigenColumn),Integer)
+                    Return CType(Me(Me.tableAperturasCajon.OrigenColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Origen' in table 'AperturasCajon' is DBNull.", e)
                 End Try

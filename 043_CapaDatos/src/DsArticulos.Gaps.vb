@@ -9710,7 +9710,7 @@ Partial Public Class DsArticulos
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddArticulos_TyCRow(ByVal Articulo As Decimal, ByVal D1 As Decimal, ByVal D2 As Decimal, ByVal D3 As Decimal, ByVal PVP1 As Decimal, ByVal PVP2 As Decimal, ByVal PVP3 As Decimal, ByVal PVP4 As Decimal, ByVal PVP5 As Decimal, ByVal PReb1 As String, ByVal DtoReb1 As String, ByVal PReb2 As String, ByVal DtoReb2 As String, ByVal PReb3 As String, ByVal DtoReb3 As String, ByVal CodigoAlternativo As String, ByVal CodigoAlternativoBDP As Integer) As Articulos_TyCRow
+        Public Overloads Function AddArticulos_TyCRow(ByVal Articulo As Decimal, ByVal D1 As Decimal, ByVal D2 As Decimal, ByVal D3 As Decimal, ByVal PVP1 As Decimal, ByVal PVP2 As Decimal, ByVal PVP3 As Decimal, ByVal PVP4 As Decimal, ByVal PVP5 As Decimal, ByVal PReb1 As Decimal, ByVal DtoReb1 As Decimal, ByVal PReb2 As Decimal, ByVal DtoReb2 As Decimal, ByVal PReb3 As Decimal, ByVal DtoReb3 As Decimal, ByVal CodigoAlternativo As String, ByVal CodigoAlternativoBDP As Integer) As Articulos_TyCRow
             Dim rowArticulos_TyCRow As Articulos_TyCRow = CType(Me.NewRow,Articulos_TyCRow)
             Dim columnValuesArray() As Object = New Object() {Articulo, D1, D2, D3, PVP1, PVP2, PVP3, PVP4, PVP5, PReb1, DtoReb1, PReb2, DtoReb2, PReb3, DtoReb3, CodigoAlternativo, CodigoAlternativoBDP}
             rowArticulos_TyCRow.ItemArray = columnValuesArray
@@ -9771,17 +9771,17 @@ Partial Public Class DsArticulos
             MyBase.Columns.Add(Me.columnPVP4)
             Me.columnPVP5 = New Global.System.Data.DataColumn("PVP5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPVP5)
-            Me.columnPReb1 = New Global.System.Data.DataColumn("PReb1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPReb1 = New Global.System.Data.DataColumn("PReb1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPReb1)
-            Me.columnDtoReb1 = New Global.System.Data.DataColumn("DtoReb1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDtoReb1 = New Global.System.Data.DataColumn("DtoReb1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDtoReb1)
-            Me.columnPReb2 = New Global.System.Data.DataColumn("PReb2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPReb2 = New Global.System.Data.DataColumn("PReb2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPReb2)
-            Me.columnDtoReb2 = New Global.System.Data.DataColumn("DtoReb2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDtoReb2 = New Global.System.Data.DataColumn("DtoReb2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDtoReb2)
-            Me.columnPReb3 = New Global.System.Data.DataColumn("PReb3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPReb3 = New Global.System.Data.DataColumn("PReb3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPReb3)
-            Me.columnDtoReb3 = New Global.System.Data.DataColumn("DtoReb3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDtoReb3 = New Global.System.Data.DataColumn("DtoReb3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDtoReb3)
             Me.columnCodigoAlternativo = New Global.System.Data.DataColumn("CodigoAlternativo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigoAlternativo)
@@ -9958,10 +9958,10 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Property PReb1() As String
+        Public Property PReb1() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableArticulos_TyC.PReb1Column),String)
+                    Return CType(Me(Me.tableArticulos_TyC.PReb1Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PReb1' in table 'Articulos_TyC' is DBNull.", e)
                 End Try
@@ -9971,10 +9971,10 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Property DtoReb1() As String
+        Public Property DtoReb1() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableArticulos_TyC.DtoReb1Column),String)
+                    Return CType(Me(Me.tableArticulos_TyC.DtoReb1Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DtoReb1' in table 'Articulos_TyC' is DBNull.", e)
                 End Try
@@ -9984,10 +9984,10 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Property PReb2() As String
+        Public Property PReb2() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableArticulos_TyC.PReb2Column),String)
+                    Return CType(Me(Me.tableArticulos_TyC.PReb2Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PReb2' in table 'Articulos_TyC' is DBNull.", e)
                 End Try
@@ -9997,10 +9997,10 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Property DtoReb2() As String
+        Public Property DtoReb2() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableArticulos_TyC.DtoReb2Column),String)
+                    Return CType(Me(Me.tableArticulos_TyC.DtoReb2Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DtoReb2' in table 'Articulos_TyC' is DBNull.", e)
                 End Try
@@ -10010,10 +10010,10 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Property PReb3() As String
+        Public Property PReb3() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableArticulos_TyC.PReb3Column),String)
+                    Return CType(Me(Me.tableArticulos_TyC.PReb3Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PReb3' in table 'Articulos_TyC' is DBNull.", e)
                 End Try
@@ -10023,10 +10023,10 @@ Partial Public Class DsArticulos
             End Set
         End Property
 
-        Public Property DtoReb3() As String
+        Public Property DtoReb3() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableArticulos_TyC.DtoReb3Column),String)
+                    Return CType(Me(Me.tableArticulos_TyC.DtoReb3Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DtoReb3' in table 'Articulos_TyC' is DBNull.", e)
                 End Try

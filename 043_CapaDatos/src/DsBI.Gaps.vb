@@ -234,7 +234,7 @@ Partial Public Class DsBI
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddRecommendations_IgRow(ByVal PLUId As Decimal, ByVal PLU1 As Integer, ByVal PLU2 As Integer, ByVal PLU3 As Integer, ByVal PLU4 As Integer, ByVal PLU5 As Integer, ByVal PLU6 As Integer, ByVal PLU7 As Integer, ByVal PLU8 As Integer, ByVal PLU9 As Integer, ByVal PLU10 As Integer) As Recommendations_IgRow
+        Public Overloads Function AddRecommendations_IgRow(ByVal PLUId As Decimal, ByVal PLU1 As Decimal, ByVal PLU2 As Decimal, ByVal PLU3 As Decimal, ByVal PLU4 As Decimal, ByVal PLU5 As Decimal, ByVal PLU6 As Decimal, ByVal PLU7 As Decimal, ByVal PLU8 As Decimal, ByVal PLU9 As Decimal, ByVal PLU10 As Decimal) As Recommendations_IgRow
             Dim rowRecommendations_IgRow As Recommendations_IgRow = CType(Me.NewRow,Recommendations_IgRow)
             Dim columnValuesArray() As Object = New Object() {PLUId, PLU1, PLU2, PLU3, PLU4, PLU5, PLU6, PLU7, PLU8, PLU9, PLU10}
             rowRecommendations_IgRow.ItemArray = columnValuesArray
@@ -273,25 +273,25 @@ Partial Public Class DsBI
         Private Sub InitClass()
             Me.columnPLUId = New Global.System.Data.DataColumn("PLUId", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLUId)
-            Me.columnPLU1 = New Global.System.Data.DataColumn("PLU1", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU1 = New Global.System.Data.DataColumn("PLU1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU1)
-            Me.columnPLU2 = New Global.System.Data.DataColumn("PLU2", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU2 = New Global.System.Data.DataColumn("PLU2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU2)
-            Me.columnPLU3 = New Global.System.Data.DataColumn("PLU3", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU3 = New Global.System.Data.DataColumn("PLU3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU3)
-            Me.columnPLU4 = New Global.System.Data.DataColumn("PLU4", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU4 = New Global.System.Data.DataColumn("PLU4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU4)
-            Me.columnPLU5 = New Global.System.Data.DataColumn("PLU5", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU5 = New Global.System.Data.DataColumn("PLU5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU5)
-            Me.columnPLU6 = New Global.System.Data.DataColumn("PLU6", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU6 = New Global.System.Data.DataColumn("PLU6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU6)
-            Me.columnPLU7 = New Global.System.Data.DataColumn("PLU7", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU7 = New Global.System.Data.DataColumn("PLU7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU7)
-            Me.columnPLU8 = New Global.System.Data.DataColumn("PLU8", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU8 = New Global.System.Data.DataColumn("PLU8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU8)
-            Me.columnPLU9 = New Global.System.Data.DataColumn("PLU9", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU9 = New Global.System.Data.DataColumn("PLU9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU9)
-            Me.columnPLU10 = New Global.System.Data.DataColumn("PLU10", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPLU10 = New Global.System.Data.DataColumn("PLU10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPLU10)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPLUId}, true))
             Me.columnPLUId.AllowDBNull = false

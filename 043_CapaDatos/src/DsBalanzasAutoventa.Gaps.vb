@@ -907,7 +907,7 @@ Partial Public Class DsBalanzasAutoventa
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddBalanzasAutoventa_LineasRow(ByVal Terminal As Decimal, ByVal Linea As Decimal, ByVal Posicion As Decimal, ByVal Numero_Identificador As String, ByVal Codigo_Articulo As Decimal, ByVal Descripcion As String) As BalanzasAutoventa_LineasRow
+        Public Overloads Function AddBalanzasAutoventa_LineasRow(ByVal Terminal As Decimal, ByVal Linea As Decimal, ByVal Posicion As Decimal, ByVal Numero_Identificador As Decimal, ByVal Codigo_Articulo As Decimal, ByVal Descripcion As String) As BalanzasAutoventa_LineasRow
             Dim rowBalanzasAutoventa_LineasRow As BalanzasAutoventa_LineasRow = CType(Me.NewRow,BalanzasAutoventa_LineasRow)
             Dim columnValuesArray() As Object = New Object() {Terminal, Linea, Posicion, Numero_Identificador, Codigo_Articulo, Descripcion}
             rowBalanzasAutoventa_LineasRow.ItemArray = columnValuesArray
@@ -945,7 +945,7 @@ Partial Public Class DsBalanzasAutoventa
             MyBase.Columns.Add(Me.columnLinea)
             Me.columnPosicion = New Global.System.Data.DataColumn("Posicion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPosicion)
-            Me.columnNumero_Identificador = New Global.System.Data.DataColumn("Numero_Identificador", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNumero_Identificador = New Global.System.Data.DataColumn("Numero_Identificador", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumero_Identificador)
             Me.columnCodigo_Articulo = New Global.System.Data.DataColumn("Codigo_Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo_Articulo)

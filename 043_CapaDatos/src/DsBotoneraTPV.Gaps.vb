@@ -288,7 +288,7 @@ Partial Public Class DsBotoneraTPV
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddBotoneraTPVRow(ByVal CodigoTerminal As Decimal, ByVal Tipo As Integer, ByVal Pagina As Integer, ByVal Fila As Integer, ByVal Columna As Integer, ByVal TamanyoH As Integer, ByVal TamanyoW As Integer, ByVal Funcion As Integer, ByVal ColoFiltro As Integer, ByVal Texto1 As String, ByVal Texto2 As String, ByVal FuncionInterna As String, ByVal CodTeclaProgramada As String) As BotoneraTPVRow
+        Public Overloads Function AddBotoneraTPVRow(ByVal CodigoTerminal As Decimal, ByVal Tipo As Integer, ByVal Pagina As Integer, ByVal Fila As Integer, ByVal Columna As Integer, ByVal TamanyoH As Integer, ByVal TamanyoW As Integer, ByVal Funcion As Integer, ByVal ColoFiltro As Integer, ByVal Texto1 As String, ByVal Texto2 As String, ByVal FuncionInterna As String, ByVal CodTeclaProgramada As Decimal) As BotoneraTPVRow
             Dim rowBotoneraTPVRow As BotoneraTPVRow = CType(Me.NewRow,BotoneraTPVRow)
             Dim columnValuesArray() As Object = New Object() {CodigoTerminal, Tipo, Pagina, Fila, Columna, TamanyoH, TamanyoW, Funcion, ColoFiltro, Texto1, Texto2, FuncionInterna, CodTeclaProgramada}
             rowBotoneraTPVRow.ItemArray = columnValuesArray
@@ -351,7 +351,7 @@ Partial Public Class DsBotoneraTPV
             MyBase.Columns.Add(Me.columnTexto2)
             Me.columnFuncionInterna = New Global.System.Data.DataColumn("FuncionInterna", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFuncionInterna)
-            Me.columnCodTeclaProgramada = New Global.System.Data.DataColumn("CodTeclaProgramada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodTeclaProgramada = New Global.System.Data.DataColumn("CodTeclaProgramada", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodTeclaProgramada)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigoTerminal, Me.columnColumna, Me.columnFila, Me.columnPagina, Me.columnTipo}, true))
             Me.columnCodigoTerminal.AllowDBNull = false
@@ -538,10 +538,10 @@ Partial Public Class DsBotoneraTPV
             End Set
         End Property
 
-        Public Property CodTeclaProgramada() As String
+        Public Property CodTeclaProgramada() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableBotoneraTPV.CodTeclaProgramadaColumn),String)
+                    Return CType(Me(Me.tableBotoneraTPV.CodTeclaProgramadaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CodTeclaProgramada' in table 'BotoneraTPV' is DBNull.", e)
                 End Try
@@ -953,7 +953,7 @@ Partial Public Class DsBotoneraTPV
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddBotoneraTPV_TeclasProgramadas_LineasRow(ByVal CodigoTeclaProgramada As String, ByVal Linea As Decimal, ByVal Funcion As Integer, ByVal FuncionEsp As Integer, ByVal CadenaEntrada As String, ByVal LeerCalculadora As Boolean) As BotoneraTPV_TeclasProgramadas_LineasRow
+        Public Overloads Function AddBotoneraTPV_TeclasProgramadas_LineasRow(ByVal CodigoTeclaProgramada As Decimal, ByVal Linea As Decimal, ByVal Funcion As Integer, ByVal FuncionEsp As Integer, ByVal CadenaEntrada As String, ByVal LeerCalculadora As Boolean) As BotoneraTPV_TeclasProgramadas_LineasRow
             Dim rowBotoneraTPV_TeclasProgramadas_LineasRow As BotoneraTPV_TeclasProgramadas_LineasRow = CType(Me.NewRow,BotoneraTPV_TeclasProgramadas_LineasRow)
             Dim columnValuesArray() As Object = New Object() {CodigoTeclaProgramada, Linea, Funcion, FuncionEsp, CadenaEntrada, LeerCalculadora}
             rowBotoneraTPV_TeclasProgramadas_LineasRow.ItemArray = columnValuesArray
@@ -961,7 +961,7 @@ Partial Public Class DsBotoneraTPV
             Return rowBotoneraTPV_TeclasProgramadas_LineasRow
         End Function
 
-        Public Function FindByCodigoTeclaProgramadaLinea(ByVal CodigoTeclaProgramada As String, ByVal Linea As Decimal) As BotoneraTPV_TeclasProgramadas_LineasRow
+        Public Function FindByCodigoTeclaProgramadaLinea(ByVal CodigoTeclaProgramada As Decimal, ByVal Linea As Decimal) As BotoneraTPV_TeclasProgramadas_LineasRow
             Return CType(Me.Rows.Find(New Object() {CodigoTeclaProgramada, Linea}),BotoneraTPV_TeclasProgramadas_LineasRow)
         End Function
 
@@ -985,7 +985,7 @@ Partial Public Class DsBotoneraTPV
         End Sub
 
         Private Sub InitClass()
-            Me.columnCodigoTeclaProgramada = New Global.System.Data.DataColumn("CodigoTeclaProgramada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodigoTeclaProgramada = New Global.System.Data.DataColumn("CodigoTeclaProgramada", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigoTeclaProgramada)
             Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea)

@@ -1287,7 +1287,7 @@ Partial Public Class DsCaja
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddCaja_LineasRow(ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Linea As Decimal, ByVal Turno As Decimal, ByVal FormaPago As Decimal, ByVal Desc_FormaPago As String, ByVal Num_Concepto As String, ByVal Concepto As String, ByVal Entrada_Salida As String, ByVal Importe_Entrada As String, ByVal Importe_Salida As String, ByVal Desglose As Boolean, ByVal Num_Impresiones As Decimal, ByVal Empleado As Decimal, ByVal CRC As Integer) As Caja_LineasRow
+        Public Overloads Function AddCaja_LineasRow(ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Linea As Decimal, ByVal Turno As Decimal, ByVal FormaPago As Decimal, ByVal Desc_FormaPago As String, ByVal Num_Concepto As Decimal, ByVal Concepto As String, ByVal Entrada_Salida As Decimal, ByVal Importe_Entrada As Decimal, ByVal Importe_Salida As Decimal, ByVal Desglose As Boolean, ByVal Num_Impresiones As Decimal, ByVal Empleado As Decimal, ByVal CRC As Integer) As Caja_LineasRow
             Dim rowCaja_LineasRow As Caja_LineasRow = CType(Me.NewRow,Caja_LineasRow)
             Dim columnValuesArray() As Object = New Object() {Terminal, Fecha, Linea, Turno, FormaPago, Desc_FormaPago, Num_Concepto, Concepto, Entrada_Salida, Importe_Entrada, Importe_Salida, Desglose, Num_Impresiones, Empleado, CRC}
             rowCaja_LineasRow.ItemArray = columnValuesArray
@@ -1340,15 +1340,15 @@ Partial Public Class DsCaja
             MyBase.Columns.Add(Me.columnFormaPago)
             Me.columnDesc_FormaPago = New Global.System.Data.DataColumn("Desc_FormaPago", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDesc_FormaPago)
-            Me.columnNum_Concepto = New Global.System.Data.DataColumn("Num_Concepto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNum_Concepto = New Global.System.Data.DataColumn("Num_Concepto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNum_Concepto)
             Me.columnConcepto = New Global.System.Data.DataColumn("Concepto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnConcepto)
-            Me.columnEntrada_Salida = New Global.System.Data.DataColumn("Entrada_Salida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEntrada_Salida = New Global.System.Data.DataColumn("Entrada_Salida", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntrada_Salida)
-            Me.columnImporte_Entrada = New Global.System.Data.DataColumn("Importe_Entrada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImporte_Entrada = New Global.System.Data.DataColumn("Importe_Entrada", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImporte_Entrada)
-            Me.columnImporte_Salida = New Global.System.Data.DataColumn("Importe_Salida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImporte_Salida = New Global.System.Data.DataColumn("Importe_Salida", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImporte_Salida)
             Me.columnDesglose = New Global.System.Data.DataColumn("Desglose", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDesglose)
@@ -1489,10 +1489,10 @@ Partial Public Class DsCaja
             End Set
         End Property
 
-        Public Property Num_Concepto() As String
+        Public Property Num_Concepto() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCaja_Lineas.Num_ConceptoColumn),String)
+                    Return CType(Me(Me.tableCaja_Lineas.Num_ConceptoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Concepto' in table 'Caja_Lineas' is DBNull.", e)
                 End Try
@@ -1515,10 +1515,10 @@ Partial Public Class DsCaja
             End Set
         End Property
 
-        Public Property Entrada_Salida() As String
+        Public Property Entrada_Salida() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCaja_Lineas.Entrada_SalidaColumn),String)
+                    Return CType(Me(Me.tableCaja_Lineas.Entrada_SalidaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Entrada_Salida' in table 'Caja_Lineas' is DBNull.", e)
                 End Try
@@ -1528,10 +1528,10 @@ Partial Public Class DsCaja
             End Set
         End Property
 
-        Public Property Importe_Entrada() As String
+        Public Property Importe_Entrada() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCaja_Lineas.Importe_EntradaColumn),String)
+                    Return CType(Me(Me.tableCaja_Lineas.Importe_EntradaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Importe_Entrada' in table 'Caja_Lineas' is DBNull.", e)
                 End Try
@@ -1541,10 +1541,10 @@ Partial Public Class DsCaja
             End Set
         End Property
 
-        Public Property Importe_Salida() As String
+        Public Property Importe_Salida() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCaja_Lineas.Importe_SalidaColumn),String)
+                    Return CType(Me(Me.tableCaja_Lineas.Importe_SalidaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Importe_Salida' in table 'Caja_Lineas' is DBNull.", e)
                 End Try

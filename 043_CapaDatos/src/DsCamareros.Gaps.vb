@@ -3250,7 +3250,7 @@ Partial Public Class DsCamareros
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddCamareros_ExtrasControlPresenciaRow(ByVal Camarero As Decimal, ByVal Linea As Decimal, ByVal Fecha As Date, ByVal Horas As Boolean, ByVal CampoNumerico As String, ByVal CampoString As String) As Camareros_ExtrasControlPresenciaRow
+        Public Overloads Function AddCamareros_ExtrasControlPresenciaRow(ByVal Camarero As Decimal, ByVal Linea As Decimal, ByVal Fecha As Date, ByVal Horas As Decimal, ByVal CampoNumerico As Decimal, ByVal CampoString As String) As Camareros_ExtrasControlPresenciaRow
             Dim rowCamareros_ExtrasControlPresenciaRow As Camareros_ExtrasControlPresenciaRow = CType(Me.NewRow,Camareros_ExtrasControlPresenciaRow)
             Dim columnValuesArray() As Object = New Object() {Camarero, Linea, Fecha, Horas, CampoNumerico, CampoString}
             rowCamareros_ExtrasControlPresenciaRow.ItemArray = columnValuesArray
@@ -3288,9 +3288,9 @@ Partial Public Class DsCamareros
             MyBase.Columns.Add(Me.columnLinea)
             Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFecha)
-            Me.columnHoras = New Global.System.Data.DataColumn("Horas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHoras = New Global.System.Data.DataColumn("Horas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHoras)
-            Me.columnCampoNumerico = New Global.System.Data.DataColumn("CampoNumerico", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCampoNumerico = New Global.System.Data.DataColumn("CampoNumerico", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCampoNumerico)
             Me.columnCampoString = New Global.System.Data.DataColumn("CampoString", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCampoString)
@@ -3385,10 +3385,10 @@ Partial Public Class DsCamareros
             End Set
         End Property
 
-        Public Property Horas() As Boolean
+        Public Property Horas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableCamareros_ExtrasControlPresencia.HorasColumn),Boolean)
+                    Return CType(Me(Me.tableCamareros_ExtrasControlPresencia.HorasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Horas' in table 'Camareros_ExtrasControlPresencia' is DBNull.", e)
                 End Try

@@ -290,7 +290,7 @@ Partial Public Class DsCintaDeControl
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddParamCintaDeControlRow(ByVal CodTerminal As String, ByVal CodImpresora As String, ByVal Directorio_Disco As String, ByVal TB_Disenyo_Pantalla As String, ByVal TB_Disenyo_Impresora As String, ByVal TB_Disenyo_Disco As String, ByVal TM_Disenyo_Pantalla As String, ByVal TM_Disenyo_Impresora As String, ByVal TM_Disenyo_Disco As String, ByVal FM_Disenyo_Pantalla As String, ByVal FM_Disenyo_Impresora As String, ByVal FM_Disenyo_Disco As String, ByVal FA_Disenyo_Pantalla As String, ByVal FA_Disenyo_Impresora As String, ByVal FA_Disenyo_Disco As String, ByVal FR_Disenyo_Pantalla As String, ByVal FR_Disenyo_Impresora As String, ByVal FR_Disenyo_Disco As String) As ParamCintaDeControlRow
+        Public Overloads Function AddParamCintaDeControlRow(ByVal CodTerminal As Decimal, ByVal CodImpresora As Decimal, ByVal Directorio_Disco As String, ByVal TB_Disenyo_Pantalla As String, ByVal TB_Disenyo_Impresora As String, ByVal TB_Disenyo_Disco As String, ByVal TM_Disenyo_Pantalla As String, ByVal TM_Disenyo_Impresora As String, ByVal TM_Disenyo_Disco As String, ByVal FM_Disenyo_Pantalla As String, ByVal FM_Disenyo_Impresora As String, ByVal FM_Disenyo_Disco As String, ByVal FA_Disenyo_Pantalla As String, ByVal FA_Disenyo_Impresora As String, ByVal FA_Disenyo_Disco As String, ByVal FR_Disenyo_Pantalla As String, ByVal FR_Disenyo_Impresora As String, ByVal FR_Disenyo_Disco As String) As ParamCintaDeControlRow
             Dim rowParamCintaDeControlRow As ParamCintaDeControlRow = CType(Me.NewRow,ParamCintaDeControlRow)
             Dim columnValuesArray() As Object = New Object() {CodTerminal, CodImpresora, Directorio_Disco, TB_Disenyo_Pantalla, TB_Disenyo_Impresora, TB_Disenyo_Disco, TM_Disenyo_Pantalla, TM_Disenyo_Impresora, TM_Disenyo_Disco, FM_Disenyo_Pantalla, FM_Disenyo_Impresora, FM_Disenyo_Disco, FA_Disenyo_Pantalla, FA_Disenyo_Impresora, FA_Disenyo_Disco, FR_Disenyo_Pantalla, FR_Disenyo_Impresora, FR_Disenyo_Disco}
             rowParamCintaDeControlRow.ItemArray = columnValuesArray
@@ -298,7 +298,7 @@ Partial Public Class DsCintaDeControl
             Return rowParamCintaDeControlRow
         End Function
 
-        Public Function FindByCodTerminal(ByVal CodTerminal As String) As ParamCintaDeControlRow
+        Public Function FindByCodTerminal(ByVal CodTerminal As Decimal) As ParamCintaDeControlRow
             Return CType(Me.Rows.Find(New Object() {CodTerminal}),ParamCintaDeControlRow)
         End Function
 
@@ -334,9 +334,9 @@ Partial Public Class DsCintaDeControl
         End Sub
 
         Private Sub InitClass()
-            Me.columnCodTerminal = New Global.System.Data.DataColumn("CodTerminal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodTerminal = New Global.System.Data.DataColumn("CodTerminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodTerminal)
-            Me.columnCodImpresora = New Global.System.Data.DataColumn("CodImpresora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodImpresora = New Global.System.Data.DataColumn("CodImpresora", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodImpresora)
             Me.columnDirectorio_Disco = New Global.System.Data.DataColumn("Directorio_Disco", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDirectorio_Disco)
@@ -421,10 +421,10 @@ Partial Public Class DsCintaDeControl
             Me.tableParamCintaDeControl = CType(Me.Table,ParamCintaDeControlDataTable)
         End Sub
 
-        Public Property CodImpresora() As String
+        Public Property CodImpresora() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableParamCintaDeControl.CodImpresoraColumn),String)
+                    Return CType(Me(Me.tableParamCintaDeControl.CodImpresoraColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CodImpresora' in table 'ParamCintaDeControl' is DBNull.", e)
                 End Try

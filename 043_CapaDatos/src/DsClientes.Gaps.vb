@@ -9541,7 +9541,7 @@ Partial Public Class DsClientes
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddCliente_EmpleadosRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Empleado As Decimal, ByVal Nombre As String, ByVal Limite_Credito_Diario As String, ByVal Fecha As Date, ByVal Importe As Decimal) As Cliente_EmpleadosRow
+        Public Overloads Function AddCliente_EmpleadosRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Empleado As Decimal, ByVal Nombre As String, ByVal Limite_Credito_Diario As Decimal, ByVal Fecha As Date, ByVal Importe As Decimal) As Cliente_EmpleadosRow
             Dim rowCliente_EmpleadosRow As Cliente_EmpleadosRow = CType(Me.NewRow,Cliente_EmpleadosRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Empleado, Nombre, Limite_Credito_Diario, Fecha, Importe}
             rowCliente_EmpleadosRow.ItemArray = columnValuesArray
@@ -9582,7 +9582,7 @@ Partial Public Class DsClientes
             MyBase.Columns.Add(Me.columnEmpleado)
             Me.columnNombre = New Global.System.Data.DataColumn("Nombre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNombre)
-            Me.columnLimite_Credito_Diario = New Global.System.Data.DataColumn("Limite_Credito_Diario", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLimite_Credito_Diario = New Global.System.Data.DataColumn("Limite_Credito_Diario", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLimite_Credito_Diario)
             Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFecha)

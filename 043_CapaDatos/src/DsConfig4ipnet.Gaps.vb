@@ -218,7 +218,7 @@ Partial Public Class DsConfig4ipnet
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_WifisafeRow(ByVal Codigo As Decimal, ByVal ActivarWifisafe As String, ByVal Adm As String, ByVal Pwd As String, ByVal Por_Cada_x_Euros As String, ByVal Dar_x_Unidades As String, ByVal Del_Plan_x As String, ByVal ConsumoMinimo As String, ByVal Gateway As String) As Config_WifisafeRow
+        Public Overloads Function AddConfig_WifisafeRow(ByVal Codigo As Decimal, ByVal ActivarWifisafe As Boolean, ByVal Adm As String, ByVal Pwd As String, ByVal Por_Cada_x_Euros As Decimal, ByVal Dar_x_Unidades As Decimal, ByVal Del_Plan_x As Decimal, ByVal ConsumoMinimo As Decimal, ByVal Gateway As String) As Config_WifisafeRow
             Dim rowConfig_WifisafeRow As Config_WifisafeRow = CType(Me.NewRow,Config_WifisafeRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, ActivarWifisafe, Adm, Pwd, Por_Cada_x_Euros, Dar_x_Unidades, Del_Plan_x, ConsumoMinimo, Gateway}
             rowConfig_WifisafeRow.ItemArray = columnValuesArray
@@ -255,19 +255,19 @@ Partial Public Class DsConfig4ipnet
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
-            Me.columnActivarWifisafe = New Global.System.Data.DataColumn("ActivarWifisafe", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnActivarWifisafe = New Global.System.Data.DataColumn("ActivarWifisafe", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnActivarWifisafe)
             Me.columnAdm = New Global.System.Data.DataColumn("Adm", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAdm)
             Me.columnPwd = New Global.System.Data.DataColumn("Pwd", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPwd)
-            Me.columnPor_Cada_x_Euros = New Global.System.Data.DataColumn("Por_Cada_x_Euros", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPor_Cada_x_Euros = New Global.System.Data.DataColumn("Por_Cada_x_Euros", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPor_Cada_x_Euros)
-            Me.columnDar_x_Unidades = New Global.System.Data.DataColumn("Dar_x_Unidades", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDar_x_Unidades = New Global.System.Data.DataColumn("Dar_x_Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDar_x_Unidades)
-            Me.columnDel_Plan_x = New Global.System.Data.DataColumn("Del_Plan_x", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDel_Plan_x = New Global.System.Data.DataColumn("Del_Plan_x", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDel_Plan_x)
-            Me.columnConsumoMinimo = New Global.System.Data.DataColumn("ConsumoMinimo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnConsumoMinimo = New Global.System.Data.DataColumn("ConsumoMinimo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnConsumoMinimo)
             Me.columnGateway = New Global.System.Data.DataColumn("Gateway", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGateway)
@@ -335,10 +335,10 @@ Partial Public Class DsConfig4ipnet
             End Set
         End Property
 
-        Public Property ActivarWifisafe() As String
+        Public Property ActivarWifisafe() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Wifisafe.ActivarWifisafeColumn),String)
+                    Return CType(Me(Me.tableConfig_Wifisafe.ActivarWifisafeColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ActivarWifisafe' in table 'Config_Wifisafe' is DBNull.", e)
                 End Try
@@ -374,10 +374,10 @@ Partial Public Class DsConfig4ipnet
             End Set
         End Property
 
-        Public Property Por_Cada_x_Euros() As String
+        Public Property Por_Cada_x_Euros() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Wifisafe.Por_Cada_x_EurosColumn),String)
+                    Return CType(Me(Me.tableConfig_Wifisafe.Por_Cada_x_EurosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Por_Cada_x_Euros' in table 'Config_Wifisafe' is DBNull.", e)
                 End Try
@@ -387,10 +387,10 @@ Partial Public Class DsConfig4ipnet
             End Set
         End Property
 
-        Public Property Dar_x_Unidades() As String
+        Public Property Dar_x_Unidades() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Wifisafe.Dar_x_UnidadesColumn),String)
+                    Return CType(Me(Me.tableConfig_Wifisafe.Dar_x_UnidadesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Dar_x_Unidades' in table 'Config_Wifisafe' is DBNull.", e)
                 End Try
@@ -400,10 +400,10 @@ Partial Public Class DsConfig4ipnet
             End Set
         End Property
 
-        Public Property Del_Plan_x() As String
+        Public Property Del_Plan_x() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Wifisafe.Del_Plan_xColumn),String)
+                    Return CType(Me(Me.tableConfig_Wifisafe.Del_Plan_xColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Del_Plan_x' in table 'Config_Wifisafe' is DBNull.", e)
                 End Try
@@ -413,10 +413,10 @@ Partial Public Class DsConfig4ipnet
             End Set
         End Property
 
-        Public Property ConsumoMinimo() As String
+        Public Property ConsumoMinimo() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Wifisafe.ConsumoMinimoColumn),String)
+                    Return CType(Me(Me.tableConfig_Wifisafe.ConsumoMinimoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ConsumoMinimo' in table 'Config_Wifisafe' is DBNull.", e)
                 End Try

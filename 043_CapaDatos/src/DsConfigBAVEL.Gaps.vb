@@ -290,7 +290,7 @@ Partial Public Class DsConfigBAVEL
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_BavelRow(ByVal Codigo As Decimal, ByVal Directorio_Destino As String, ByVal Emisor_ID As String, ByVal Emisor_Nombre_Comercial As String, ByVal Emisor_Nombre_Fiscal As String, ByVal Emisor_CIF As String, ByVal Emisor_Direccion As String, ByVal Emisor_Poblacion As String, ByVal Emisor_Provincia As String, ByVal Emisor_CP As String, ByVal Emisor_Pais As String, ByVal Tipo_Servicio As String, ByVal Comentario1 As String, ByVal Comentario2 As String, ByVal Comentario3 As String, ByVal Tipo_Envio As Decimal, ByVal Login_Usuario As String, ByVal Login_Password As String) As Config_BavelRow
+        Public Overloads Function AddConfig_BavelRow(ByVal Codigo As Decimal, ByVal Directorio_Destino As String, ByVal Emisor_ID As String, ByVal Emisor_Nombre_Comercial As String, ByVal Emisor_Nombre_Fiscal As String, ByVal Emisor_CIF As String, ByVal Emisor_Direccion As String, ByVal Emisor_Poblacion As String, ByVal Emisor_Provincia As String, ByVal Emisor_CP As String, ByVal Emisor_Pais As String, ByVal Tipo_Servicio As Decimal, ByVal Comentario1 As String, ByVal Comentario2 As String, ByVal Comentario3 As String, ByVal Tipo_Envio As Decimal, ByVal Login_Usuario As String, ByVal Login_Password As String) As Config_BavelRow
             Dim rowConfig_BavelRow As Config_BavelRow = CType(Me.NewRow,Config_BavelRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Directorio_Destino, Emisor_ID, Emisor_Nombre_Comercial, Emisor_Nombre_Fiscal, Emisor_CIF, Emisor_Direccion, Emisor_Poblacion, Emisor_Provincia, Emisor_CP, Emisor_Pais, Tipo_Servicio, Comentario1, Comentario2, Comentario3, Tipo_Envio, Login_Usuario, Login_Password}
             rowConfig_BavelRow.ItemArray = columnValuesArray
@@ -356,7 +356,7 @@ Partial Public Class DsConfigBAVEL
             MyBase.Columns.Add(Me.columnEmisor_CP)
             Me.columnEmisor_Pais = New Global.System.Data.DataColumn("Emisor_Pais", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEmisor_Pais)
-            Me.columnTipo_Servicio = New Global.System.Data.DataColumn("Tipo_Servicio", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipo_Servicio = New Global.System.Data.DataColumn("Tipo_Servicio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Servicio)
             Me.columnComentario1 = New Global.System.Data.DataColumn("Comentario1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnComentario1)
@@ -564,10 +564,10 @@ Partial Public Class DsConfigBAVEL
             End Set
         End Property
 
-        Public Property Tipo_Servicio() As String
+        Public Property Tipo_Servicio() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Bavel.Tipo_ServicioColumn),String)
+                    Return CType(Me(Me.tableConfig_Bavel.Tipo_ServicioColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Servicio' in table 'Config_Bavel' is DBNull.", e)
                 End Try

@@ -466,7 +466,7 @@ Partial Public Class DsConfigExport
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_ExportRow(ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal Term_ini As String, ByVal Term_fin As String, ByVal Prefijo As String, ByVal Ruta As String, ByVal TB As Boolean, ByVal TM As Boolean, ByVal FM As Boolean, ByVal FA As Boolean, ByVal FR As Boolean, ByVal AL As Boolean, ByVal OD11 As Boolean, ByVal OD12 As Boolean, ByVal OD13 As Boolean, ByVal OD14 As Boolean, ByVal OD15 As Boolean, ByVal TipoExport As String, ByVal Clientes As Boolean, ByVal ClientesSDO As Boolean, ByVal Articulos As Boolean, ByVal Albaranes_Compra As Boolean, ByVal Facturas_Compra As Boolean, ByVal Proveedores As Boolean, ByVal Departamentos As Boolean, ByVal Familias As Boolean, ByVal Subfamilias As Boolean, ByVal Codigos_Alternativos As Boolean, ByVal OD16 As Boolean, ByVal OD17 As Boolean, ByVal OD18 As Boolean, ByVal OD19 As Boolean, ByVal OD20 As Boolean, ByVal Puntos As Boolean, ByVal CaracterSeparadorTXT As String, ByVal Albaranes_Venta As Boolean, ByVal Facturas_Venta As Boolean, ByVal IncluirSerie As Boolean, ByVal Regularizaciones As Boolean, ByVal SubLineas_Documentos As Boolean) As Config_ExportRow
+        Public Overloads Function AddConfig_ExportRow(ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal Term_ini As Decimal, ByVal Term_fin As Decimal, ByVal Prefijo As String, ByVal Ruta As String, ByVal TB As Boolean, ByVal TM As Boolean, ByVal FM As Boolean, ByVal FA As Boolean, ByVal FR As Boolean, ByVal AL As Boolean, ByVal OD11 As Boolean, ByVal OD12 As Boolean, ByVal OD13 As Boolean, ByVal OD14 As Boolean, ByVal OD15 As Boolean, ByVal TipoExport As Decimal, ByVal Clientes As Boolean, ByVal ClientesSDO As Boolean, ByVal Articulos As Boolean, ByVal Albaranes_Compra As Boolean, ByVal Facturas_Compra As Boolean, ByVal Proveedores As Boolean, ByVal Departamentos As Boolean, ByVal Familias As Boolean, ByVal Subfamilias As Boolean, ByVal Codigos_Alternativos As Boolean, ByVal OD16 As Boolean, ByVal OD17 As Boolean, ByVal OD18 As Boolean, ByVal OD19 As Boolean, ByVal OD20 As Boolean, ByVal Puntos As Boolean, ByVal CaracterSeparadorTXT As String, ByVal Albaranes_Venta As Boolean, ByVal Facturas_Venta As Boolean, ByVal IncluirSerie As Boolean, ByVal Regularizaciones As Boolean, ByVal SubLineas_Documentos As Boolean) As Config_ExportRow
             Dim rowConfig_ExportRow As Config_ExportRow = CType(Me.NewRow,Config_ExportRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion, Term_ini, Term_fin, Prefijo, Ruta, TB, TM, FM, FA, FR, AL, OD11, OD12, OD13, OD14, OD15, TipoExport, Clientes, ClientesSDO, Articulos, Albaranes_Compra, Facturas_Compra, Proveedores, Departamentos, Familias, Subfamilias, Codigos_Alternativos, OD16, OD17, OD18, OD19, OD20, Puntos, CaracterSeparadorTXT, Albaranes_Venta, Facturas_Venta, IncluirSerie, Regularizaciones, SubLineas_Documentos}
             rowConfig_ExportRow.ItemArray = columnValuesArray
@@ -536,9 +536,9 @@ Partial Public Class DsConfigExport
             MyBase.Columns.Add(Me.columnCodigo)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnTerm_ini = New Global.System.Data.DataColumn("Term_ini", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTerm_ini = New Global.System.Data.DataColumn("Term_ini", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerm_ini)
-            Me.columnTerm_fin = New Global.System.Data.DataColumn("Term_fin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTerm_fin = New Global.System.Data.DataColumn("Term_fin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerm_fin)
             Me.columnPrefijo = New Global.System.Data.DataColumn("Prefijo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPrefijo)
@@ -566,7 +566,7 @@ Partial Public Class DsConfigExport
             MyBase.Columns.Add(Me.columnOD14)
             Me.columnOD15 = New Global.System.Data.DataColumn("OD15", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOD15)
-            Me.columnTipoExport = New Global.System.Data.DataColumn("TipoExport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipoExport = New Global.System.Data.DataColumn("TipoExport", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipoExport)
             Me.columnClientes = New Global.System.Data.DataColumn("Clientes", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnClientes)
@@ -689,10 +689,10 @@ Partial Public Class DsConfigExport
             End Set
         End Property
 
-        Public Property Term_ini() As String
+        Public Property Term_ini() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Export.Term_iniColumn),String)
+                    Return CType(Me(Me.tableConfig_Export.Term_iniColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Term_ini' in table 'Config_Export' is DBNull.", e)
                 End Try
@@ -702,10 +702,10 @@ Partial Public Class DsConfigExport
             End Set
         End Property
 
-        Public Property Term_fin() As String
+        Public Property Term_fin() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Export.Term_finColumn),String)
+                    Return CType(Me(Me.tableConfig_Export.Term_finColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Term_fin' in table 'Config_Export' is DBNull.", e)
                 End Try
@@ -806,10 +806,10 @@ Partial Public Class DsConfigExport
             End Set
         End Property
 
-        Public Property TipoExport() As String
+        Public Property TipoExport() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Export.TipoExportColumn),String)
+                    Return CType(Me(Me.tableConfig_Export.TipoExportColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TipoExport' in table 'Config_Export' is DBNull.", e)
                 End Try

@@ -274,7 +274,7 @@ Partial Public Class DsConfigFidelizacion
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_FidelizacionRow(ByVal Codigo As Decimal, ByVal Por_Cada_x_Euros As String, ByVal Regalar_x_Puntos As String, ByVal Puntos_Minimos As String, ByVal Puntos_Extras As Decimal, ByVal Importe_Superior_a As String, ByVal DarPuntos_CompraMinima As String, ByVal Son_XX_Puntos As String, ByVal Emitir_Comprobante_Pago As Boolean, ByVal Cada_Centimo As String, ByVal Conexion As String, ByVal Servidor As String, ByVal InstanciaSQL As String, ByVal Usuario As String, ByVal Password As String, ByVal Activar_Conexion As Boolean) As Config_FidelizacionRow
+        Public Overloads Function AddConfig_FidelizacionRow(ByVal Codigo As Decimal, ByVal Por_Cada_x_Euros As Decimal, ByVal Regalar_x_Puntos As Decimal, ByVal Puntos_Minimos As Decimal, ByVal Puntos_Extras As Decimal, ByVal Importe_Superior_a As Decimal, ByVal DarPuntos_CompraMinima As Decimal, ByVal Son_XX_Puntos As Decimal, ByVal Emitir_Comprobante_Pago As Boolean, ByVal Cada_Centimo As Decimal, ByVal Conexion As String, ByVal Servidor As String, ByVal InstanciaSQL As String, ByVal Usuario As String, ByVal Password As String, ByVal Activar_Conexion As Boolean) As Config_FidelizacionRow
             Dim rowConfig_FidelizacionRow As Config_FidelizacionRow = CType(Me.NewRow,Config_FidelizacionRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Por_Cada_x_Euros, Regalar_x_Puntos, Puntos_Minimos, Puntos_Extras, Importe_Superior_a, DarPuntos_CompraMinima, Son_XX_Puntos, Emitir_Comprobante_Pago, Cada_Centimo, Conexion, Servidor, InstanciaSQL, Usuario, Password, Activar_Conexion}
             rowConfig_FidelizacionRow.ItemArray = columnValuesArray
@@ -318,23 +318,23 @@ Partial Public Class DsConfigFidelizacion
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
-            Me.columnPor_Cada_x_Euros = New Global.System.Data.DataColumn("Por_Cada_x_Euros", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPor_Cada_x_Euros = New Global.System.Data.DataColumn("Por_Cada_x_Euros", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPor_Cada_x_Euros)
-            Me.columnRegalar_x_Puntos = New Global.System.Data.DataColumn("Regalar_x_Puntos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRegalar_x_Puntos = New Global.System.Data.DataColumn("Regalar_x_Puntos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRegalar_x_Puntos)
-            Me.columnPuntos_Minimos = New Global.System.Data.DataColumn("Puntos_Minimos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPuntos_Minimos = New Global.System.Data.DataColumn("Puntos_Minimos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPuntos_Minimos)
             Me.columnPuntos_Extras = New Global.System.Data.DataColumn("Puntos_Extras", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPuntos_Extras)
-            Me.columnImporte_Superior_a = New Global.System.Data.DataColumn("Importe_Superior_a", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImporte_Superior_a = New Global.System.Data.DataColumn("Importe_Superior_a", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImporte_Superior_a)
-            Me.columnDarPuntos_CompraMinima = New Global.System.Data.DataColumn("DarPuntos_CompraMinima", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDarPuntos_CompraMinima = New Global.System.Data.DataColumn("DarPuntos_CompraMinima", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDarPuntos_CompraMinima)
-            Me.columnSon_XX_Puntos = New Global.System.Data.DataColumn("Son_XX_Puntos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSon_XX_Puntos = New Global.System.Data.DataColumn("Son_XX_Puntos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSon_XX_Puntos)
             Me.columnEmitir_Comprobante_Pago = New Global.System.Data.DataColumn("Emitir_Comprobante_Pago", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEmitir_Comprobante_Pago)
-            Me.columnCada_Centimo = New Global.System.Data.DataColumn("Cada_Centimo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCada_Centimo = New Global.System.Data.DataColumn("Cada_Centimo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCada_Centimo)
             Me.columnConexion = New Global.System.Data.DataColumn("Conexion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnConexion)
@@ -412,10 +412,10 @@ Partial Public Class DsConfigFidelizacion
             End Set
         End Property
 
-        Public Property Por_Cada_x_Euros() As String
+        Public Property Por_Cada_x_Euros() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Fidelizacion.Por_Cada_x_EurosColumn),String)
+                    Return CType(Me(Me.tableConfig_Fidelizacion.Por_Cada_x_EurosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Por_Cada_x_Euros' in table 'Config_Fidelizacion' is DBNull.", e)
                 End Try
@@ -425,10 +425,10 @@ Partial Public Class DsConfigFidelizacion
             End Set
         End Property
 
-        Public Property Regalar_x_Puntos() As String
+        Public Property Regalar_x_Puntos() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Fidelizacion.Regalar_x_PuntosColumn),String)
+                    Return CType(Me(Me.tableConfig_Fidelizacion.Regalar_x_PuntosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Regalar_x_Puntos' in table 'Config_Fidelizacion' is DBNull.", e)
                 End Try
@@ -438,10 +438,10 @@ Partial Public Class DsConfigFidelizacion
             End Set
         End Property
 
-        Public Property Puntos_Minimos() As String
+        Public Property Puntos_Minimos() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Fidelizacion.Puntos_MinimosColumn),String)
+                    Return CType(Me(Me.tableConfig_Fidelizacion.Puntos_MinimosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Puntos_Minimos' in table 'Config_Fidelizacion' is DBNull.", e)
                 End Try
@@ -464,10 +464,10 @@ Partial Public Class DsConfigFidelizacion
             End Set
         End Property
 
-        Public Property Importe_Superior_a() As String
+        Public Property Importe_Superior_a() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Fidelizacion.Importe_Superior_aColumn),String)
+                    Return CType(Me(Me.tableConfig_Fidelizacion.Importe_Superior_aColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Importe_Superior_a' in table 'Config_Fidelizacion' is DBNull.", e)
                 End Try
@@ -477,10 +477,10 @@ Partial Public Class DsConfigFidelizacion
             End Set
         End Property
 
-        Public Property DarPuntos_CompraMinima() As String
+        Public Property DarPuntos_CompraMinima() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Fidelizacion.DarPuntos_CompraMinimaColumn),String)
+                    Return CType(Me(Me.tableConfig_Fidelizacion.DarPuntos_CompraMinimaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'DarPuntos_CompraMinima' in table 'Config_Fidelizacion' is DBNull.", e)
                 End Try
@@ -490,10 +490,10 @@ Partial Public Class DsConfigFidelizacion
             End Set
         End Property
 
-        Public Property Son_XX_Puntos() As String
+        Public Property Son_XX_Puntos() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Fidelizacion.Son_XX_PuntosColumn),String)
+                    Return CType(Me(Me.tableConfig_Fidelizacion.Son_XX_PuntosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Son_XX_Puntos' in table 'Config_Fidelizacion' is DBNull.", e)
                 End Try
@@ -516,10 +516,10 @@ Partial Public Class DsConfigFidelizacion
             End Set
         End Property
 
-        Public Property Cada_Centimo() As String
+        Public Property Cada_Centimo() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Fidelizacion.Cada_CentimoColumn),String)
+                    Return CType(Me(Me.tableConfig_Fidelizacion.Cada_CentimoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Cada_Centimo' in table 'Config_Fidelizacion' is DBNull.", e)
                 End Try

@@ -194,7 +194,7 @@ Partial Public Class DsConfigReservas
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_Reservas_CabeceraRow(ByVal Codigo As Decimal, ByVal Hora_inicial As String, ByVal Hora_Final As String, ByVal Intervalo As Decimal, ByVal Control_Cantidad As String, ByVal FechaActual_PorDefecto As Boolean) As Config_Reservas_CabeceraRow
+        Public Overloads Function AddConfig_Reservas_CabeceraRow(ByVal Codigo As Decimal, ByVal Hora_inicial As Decimal, ByVal Hora_Final As Decimal, ByVal Intervalo As Decimal, ByVal Control_Cantidad As Decimal, ByVal FechaActual_PorDefecto As Boolean) As Config_Reservas_CabeceraRow
             Dim rowConfig_Reservas_CabeceraRow As Config_Reservas_CabeceraRow = CType(Me.NewRow,Config_Reservas_CabeceraRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Hora_inicial, Hora_Final, Intervalo, Control_Cantidad, FechaActual_PorDefecto}
             rowConfig_Reservas_CabeceraRow.ItemArray = columnValuesArray
@@ -228,13 +228,13 @@ Partial Public Class DsConfigReservas
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
-            Me.columnHora_inicial = New Global.System.Data.DataColumn("Hora_inicial", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHora_inicial = New Global.System.Data.DataColumn("Hora_inicial", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHora_inicial)
-            Me.columnHora_Final = New Global.System.Data.DataColumn("Hora_Final", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnHora_Final = New Global.System.Data.DataColumn("Hora_Final", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHora_Final)
             Me.columnIntervalo = New Global.System.Data.DataColumn("Intervalo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIntervalo)
-            Me.columnControl_Cantidad = New Global.System.Data.DataColumn("Control_Cantidad", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnControl_Cantidad = New Global.System.Data.DataColumn("Control_Cantidad", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnControl_Cantidad)
             Me.columnFechaActual_PorDefecto = New Global.System.Data.DataColumn("FechaActual_PorDefecto", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFechaActual_PorDefecto)
@@ -302,10 +302,10 @@ Partial Public Class DsConfigReservas
             End Set
         End Property
 
-        Public Property Hora_inicial() As String
+        Public Property Hora_inicial() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Reservas_Cabecera.Hora_inicialColumn),String)
+                    Return CType(Me(Me.tableConfig_Reservas_Cabecera.Hora_inicialColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_inicial' in table 'Config_Reservas_Cabecera' is DBNull.", e)
                 End Try
@@ -315,10 +315,10 @@ Partial Public Class DsConfigReservas
             End Set
         End Property
 
-        Public Property Hora_Final() As String
+        Public Property Hora_Final() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Reservas_Cabecera.Hora_FinalColumn),String)
+                    Return CType(Me(Me.tableConfig_Reservas_Cabecera.Hora_FinalColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Final' in table 'Config_Reservas_Cabecera' is DBNull.", e)
                 End Try
@@ -341,10 +341,10 @@ Partial Public Class DsConfigReservas
             End Set
         End Property
 
-        Public Property Control_Cantidad() As String
+        Public Property Control_Cantidad() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Reservas_Cabecera.Control_CantidadColumn),String)
+                    Return CType(Me(Me.tableConfig_Reservas_Cabecera.Control_CantidadColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Control_Cantidad' in table 'Config_Reservas_Cabecera' is DBNull.", e)
                 End Try

@@ -210,7 +210,7 @@ Partial Public Class DsConfigSegurWifi
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_SegurWifiRow(ByVal Codigo As Decimal, ByVal ActivarSegurWifi As Boolean, ByVal NombrePortal As String, ByVal Por_Cada_x_Euros As String, ByVal Dar_x_Minutos As String, ByVal ConsumoMinimo As String, ByVal RedondearAlAlza As Boolean, ByVal Contador As Decimal) As Config_SegurWifiRow
+        Public Overloads Function AddConfig_SegurWifiRow(ByVal Codigo As Decimal, ByVal ActivarSegurWifi As Boolean, ByVal NombrePortal As String, ByVal Por_Cada_x_Euros As Decimal, ByVal Dar_x_Minutos As Decimal, ByVal ConsumoMinimo As Decimal, ByVal RedondearAlAlza As Boolean, ByVal Contador As Decimal) As Config_SegurWifiRow
             Dim rowConfig_SegurWifiRow As Config_SegurWifiRow = CType(Me.NewRow,Config_SegurWifiRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, ActivarSegurWifi, NombrePortal, Por_Cada_x_Euros, Dar_x_Minutos, ConsumoMinimo, RedondearAlAlza, Contador}
             rowConfig_SegurWifiRow.ItemArray = columnValuesArray
@@ -250,11 +250,11 @@ Partial Public Class DsConfigSegurWifi
             MyBase.Columns.Add(Me.columnActivarSegurWifi)
             Me.columnNombrePortal = New Global.System.Data.DataColumn("NombrePortal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNombrePortal)
-            Me.columnPor_Cada_x_Euros = New Global.System.Data.DataColumn("Por_Cada_x_Euros", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPor_Cada_x_Euros = New Global.System.Data.DataColumn("Por_Cada_x_Euros", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPor_Cada_x_Euros)
-            Me.columnDar_x_Minutos = New Global.System.Data.DataColumn("Dar_x_Minutos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDar_x_Minutos = New Global.System.Data.DataColumn("Dar_x_Minutos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDar_x_Minutos)
-            Me.columnConsumoMinimo = New Global.System.Data.DataColumn("ConsumoMinimo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnConsumoMinimo = New Global.System.Data.DataColumn("ConsumoMinimo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnConsumoMinimo)
             Me.columnRedondearAlAlza = New Global.System.Data.DataColumn("RedondearAlAlza", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRedondearAlAlza)
@@ -350,10 +350,10 @@ Partial Public Class DsConfigSegurWifi
             End Set
         End Property
 
-        Public Property Por_Cada_x_Euros() As String
+        Public Property Por_Cada_x_Euros() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_SegurWifi.Por_Cada_x_EurosColumn),String)
+                    Return CType(Me(Me.tableConfig_SegurWifi.Por_Cada_x_EurosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Por_Cada_x_Euros' in table 'Config_SegurWifi' is DBNull.", e)
                 End Try
@@ -363,10 +363,10 @@ Partial Public Class DsConfigSegurWifi
             End Set
         End Property
 
-        Public Property Dar_x_Minutos() As String
+        Public Property Dar_x_Minutos() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_SegurWifi.Dar_x_MinutosColumn),String)
+                    Return CType(Me(Me.tableConfig_SegurWifi.Dar_x_MinutosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Dar_x_Minutos' in table 'Config_SegurWifi' is DBNull.", e)
                 End Try
@@ -376,10 +376,10 @@ Partial Public Class DsConfigSegurWifi
             End Set
         End Property
 
-        Public Property ConsumoMinimo() As String
+        Public Property ConsumoMinimo() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_SegurWifi.ConsumoMinimoColumn),String)
+                    Return CType(Me(Me.tableConfig_SegurWifi.ConsumoMinimoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'ConsumoMinimo' in table 'Config_SegurWifi' is DBNull.", e)
                 End Try

@@ -272,7 +272,7 @@ Partial Public Class DsConfig_Autofactura
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_AutoFacturaRow(ByVal Codigo As Decimal, ByVal Logo_Establecimiento As String, ByVal Nombre_Establecimiento As String, ByVal Codigo_Config_Email As Decimal, ByVal Nif_Empresa As String, ByVal NumeroOrden As String, ByVal Identificador As String, ByVal Intervalo_ConsultaWeb As String, ByVal Literal1 As String, ByVal Literal2 As String, ByVal Terminal_Escucha As Decimal) As Config_AutoFacturaRow
+        Public Overloads Function AddConfig_AutoFacturaRow(ByVal Codigo As Decimal, ByVal Logo_Establecimiento As String, ByVal Nombre_Establecimiento As String, ByVal Codigo_Config_Email As Decimal, ByVal Nif_Empresa As String, ByVal NumeroOrden As Decimal, ByVal Identificador As String, ByVal Intervalo_ConsultaWeb As Decimal, ByVal Literal1 As String, ByVal Literal2 As String, ByVal Terminal_Escucha As Decimal) As Config_AutoFacturaRow
             Dim rowConfig_AutoFacturaRow As Config_AutoFacturaRow = CType(Me.NewRow,Config_AutoFacturaRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Logo_Establecimiento, Nombre_Establecimiento, Codigo_Config_Email, Nif_Empresa, NumeroOrden, Identificador, Intervalo_ConsultaWeb, Literal1, Literal2, Terminal_Escucha}
             rowConfig_AutoFacturaRow.ItemArray = columnValuesArray
@@ -319,11 +319,11 @@ Partial Public Class DsConfig_Autofactura
             MyBase.Columns.Add(Me.columnCodigo_Config_Email)
             Me.columnNif_Empresa = New Global.System.Data.DataColumn("Nif_Empresa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNif_Empresa)
-            Me.columnNumeroOrden = New Global.System.Data.DataColumn("NumeroOrden", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNumeroOrden = New Global.System.Data.DataColumn("NumeroOrden", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumeroOrden)
             Me.columnIdentificador = New Global.System.Data.DataColumn("Identificador", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIdentificador)
-            Me.columnIntervalo_ConsultaWeb = New Global.System.Data.DataColumn("Intervalo_ConsultaWeb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIntervalo_ConsultaWeb = New Global.System.Data.DataColumn("Intervalo_ConsultaWeb", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIntervalo_ConsultaWeb)
             Me.columnLiteral1 = New Global.System.Data.DataColumn("Literal1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLiteral1)
@@ -447,10 +447,10 @@ Partial Public Class DsConfig_Autofactura
             End Set
         End Property
 
-        Public Property NumeroOrden() As String
+        Public Property NumeroOrden() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_AutoFactura.NumeroOrdenColumn),String)
+                    Return CType(Me(Me.tableConfig_AutoFactura.NumeroOrdenColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NumeroOrden' in table 'Config_AutoFactura' is DBNull.", e)
                 End Try
@@ -473,10 +473,10 @@ Partial Public Class DsConfig_Autofactura
             End Set
         End Property
 
-        Public Property Intervalo_ConsultaWeb() As String
+        Public Property Intervalo_ConsultaWeb() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_AutoFactura.Intervalo_ConsultaWebColumn),String)
+                    Return CType(Me(Me.tableConfig_AutoFactura.Intervalo_ConsultaWebColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Intervalo_ConsultaWeb' in table 'Config_AutoFactura' is DBNull.", e)
                 End Try

@@ -202,7 +202,7 @@ Partial Public Class DsConfig_PuestaACeroDis
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_PuestaAceroDisRow(ByVal Codigo As Decimal, ByVal Opcion_Puesta_A_Cero_Perchas As String, ByVal Dias_Antes_Perchas As String, ByVal PassWord_Perchas As String, ByVal Opcion_Puesta_A_Cero_Consumiciones As String, ByVal Dias_Antes_Consumiciones As String, ByVal PassWord_Consumiciones As String) As Config_PuestaAceroDisRow
+        Public Overloads Function AddConfig_PuestaAceroDisRow(ByVal Codigo As Decimal, ByVal Opcion_Puesta_A_Cero_Perchas As Decimal, ByVal Dias_Antes_Perchas As Decimal, ByVal PassWord_Perchas As String, ByVal Opcion_Puesta_A_Cero_Consumiciones As Decimal, ByVal Dias_Antes_Consumiciones As Decimal, ByVal PassWord_Consumiciones As String) As Config_PuestaAceroDisRow
             Dim rowConfig_PuestaAceroDisRow As Config_PuestaAceroDisRow = CType(Me.NewRow,Config_PuestaAceroDisRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Opcion_Puesta_A_Cero_Perchas, Dias_Antes_Perchas, PassWord_Perchas, Opcion_Puesta_A_Cero_Consumiciones, Dias_Antes_Consumiciones, PassWord_Consumiciones}
             rowConfig_PuestaAceroDisRow.ItemArray = columnValuesArray
@@ -237,15 +237,15 @@ Partial Public Class DsConfig_PuestaACeroDis
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
-            Me.columnOpcion_Puesta_A_Cero_Perchas = New Global.System.Data.DataColumn("Opcion_Puesta_A_Cero_Perchas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOpcion_Puesta_A_Cero_Perchas = New Global.System.Data.DataColumn("Opcion_Puesta_A_Cero_Perchas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOpcion_Puesta_A_Cero_Perchas)
-            Me.columnDias_Antes_Perchas = New Global.System.Data.DataColumn("Dias_Antes_Perchas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDias_Antes_Perchas = New Global.System.Data.DataColumn("Dias_Antes_Perchas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDias_Antes_Perchas)
             Me.columnPassWord_Perchas = New Global.System.Data.DataColumn("PassWord_Perchas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPassWord_Perchas)
-            Me.columnOpcion_Puesta_A_Cero_Consumiciones = New Global.System.Data.DataColumn("Opcion_Puesta_A_Cero_Consumiciones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOpcion_Puesta_A_Cero_Consumiciones = New Global.System.Data.DataColumn("Opcion_Puesta_A_Cero_Consumiciones", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOpcion_Puesta_A_Cero_Consumiciones)
-            Me.columnDias_Antes_Consumiciones = New Global.System.Data.DataColumn("Dias_Antes_Consumiciones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDias_Antes_Consumiciones = New Global.System.Data.DataColumn("Dias_Antes_Consumiciones", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDias_Antes_Consumiciones)
             Me.columnPassWord_Consumiciones = New Global.System.Data.DataColumn("PassWord_Consumiciones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPassWord_Consumiciones)
@@ -313,10 +313,10 @@ Partial Public Class DsConfig_PuestaACeroDis
             End Set
         End Property
 
-        Public Property Opcion_Puesta_A_Cero_Perchas() As String
+        Public Property Opcion_Puesta_A_Cero_Perchas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_PuestaAceroDis.Opcion_Puesta_A_Cero_PerchasColumn),String)
+                    Return CType(Me(Me.tableConfig_PuestaAceroDis.Opcion_Puesta_A_Cero_PerchasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Opcion_Puesta_A_Cero_Perchas' in table 'Config_PuestaAceroDis' is DBNull.", e)
                 End Try
@@ -326,10 +326,10 @@ Partial Public Class DsConfig_PuestaACeroDis
             End Set
         End Property
 
-        Public Property Dias_Antes_Perchas() As String
+        Public Property Dias_Antes_Perchas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_PuestaAceroDis.Dias_Antes_PerchasColumn),String)
+                    Return CType(Me(Me.tableConfig_PuestaAceroDis.Dias_Antes_PerchasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Dias_Antes_Perchas' in table 'Config_PuestaAceroDis' is DBNull.", e)
                 End Try
@@ -352,10 +352,10 @@ Partial Public Class DsConfig_PuestaACeroDis
             End Set
         End Property
 
-        Public Property Opcion_Puesta_A_Cero_Consumiciones() As String
+        Public Property Opcion_Puesta_A_Cero_Consumiciones() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_PuestaAceroDis.Opcion_Puesta_A_Cero_ConsumicionesColumn),String)
+                    Return CType(Me(Me.tableConfig_PuestaAceroDis.Opcion_Puesta_A_Cero_ConsumicionesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Opcion_Puesta_A_Cero_Consumiciones' in table 'Config_PuestaAceroDis' is DBNull.", e)
                 End Try
@@ -365,10 +365,10 @@ Partial Public Class DsConfig_PuestaACeroDis
             End Set
         End Property
 
-        Public Property Dias_Antes_Consumiciones() As String
+        Public Property Dias_Antes_Consumiciones() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_PuestaAceroDis.Dias_Antes_ConsumicionesColumn),String)
+                    Return CType(Me(Me.tableConfig_PuestaAceroDis.Dias_Antes_ConsumicionesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Dias_Antes_Consumiciones' in table 'Config_PuestaAceroDis' is DBNull.", e)
                 End Try

@@ -386,7 +386,7 @@ Partial Public Class DsConfig_SyleNex
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_SyleNexRow(ByVal Perfil As Decimal, ByVal Nombre_Establicimiento As String, ByVal IP_Publica As String, ByVal MostrarDesc_SelecIdioma As Boolean, ByVal Empleado As Decimal, ByVal Terminal_Asociado As Decimal, ByVal Tipo_Cierre As Decimal, ByVal Descripcion As String, ByVal Longitud As String, ByVal Latitud As String, ByVal PuertoPublico As String, ByVal Login As String, ByVal Password As String, ByVal LlamarAlCamarero As Boolean, ByVal PedirPagarPorSeparado As Boolean, ByVal ImagenPortada As String, ByVal RadioPermitido As String, ByVal Url_ConcidionesCompra As String, ByVal Forma_Pago As Decimal, ByVal PermitirPagarPorPartes As Boolean, ByVal Tipo_Funcionamiento As String, ByVal ActivarModoTest As Boolean, ByVal Razon_Social As String, ByVal Direccion As String, ByVal Codigo_Postal As String, ByVal Poblacion As String, ByVal Provincia As String, ByVal NIF As String, ByVal Telefono As String, ByVal Email As String) As Config_SyleNexRow
+        Public Overloads Function AddConfig_SyleNexRow(ByVal Perfil As Decimal, ByVal Nombre_Establicimiento As String, ByVal IP_Publica As String, ByVal MostrarDesc_SelecIdioma As Boolean, ByVal Empleado As Decimal, ByVal Terminal_Asociado As Decimal, ByVal Tipo_Cierre As Decimal, ByVal Descripcion As String, ByVal Longitud As Decimal, ByVal Latitud As Decimal, ByVal PuertoPublico As Decimal, ByVal Login As String, ByVal Password As String, ByVal LlamarAlCamarero As Boolean, ByVal PedirPagarPorSeparado As Boolean, ByVal ImagenPortada As String, ByVal RadioPermitido As Decimal, ByVal Url_ConcidionesCompra As String, ByVal Forma_Pago As Decimal, ByVal PermitirPagarPorPartes As Boolean, ByVal Tipo_Funcionamiento As Decimal, ByVal ActivarModoTest As Boolean, ByVal Razon_Social As String, ByVal Direccion As String, ByVal Codigo_Postal As String, ByVal Poblacion As String, ByVal Provincia As String, ByVal NIF As String, ByVal Telefono As String, ByVal Email As String) As Config_SyleNexRow
             Dim rowConfig_SyleNexRow As Config_SyleNexRow = CType(Me.NewRow,Config_SyleNexRow)
             Dim columnValuesArray() As Object = New Object() {Perfil, Nombre_Establicimiento, IP_Publica, MostrarDesc_SelecIdioma, Empleado, Terminal_Asociado, Tipo_Cierre, Descripcion, Longitud, Latitud, PuertoPublico, Login, Password, LlamarAlCamarero, PedirPagarPorSeparado, ImagenPortada, RadioPermitido, Url_ConcidionesCompra, Forma_Pago, PermitirPagarPorPartes, Tipo_Funcionamiento, ActivarModoTest, Razon_Social, Direccion, Codigo_Postal, Poblacion, Provincia, NIF, Telefono, Email}
             rowConfig_SyleNexRow.ItemArray = columnValuesArray
@@ -458,11 +458,11 @@ Partial Public Class DsConfig_SyleNex
             MyBase.Columns.Add(Me.columnTipo_Cierre)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnLongitud = New Global.System.Data.DataColumn("Longitud", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLongitud = New Global.System.Data.DataColumn("Longitud", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLongitud)
-            Me.columnLatitud = New Global.System.Data.DataColumn("Latitud", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLatitud = New Global.System.Data.DataColumn("Latitud", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLatitud)
-            Me.columnPuertoPublico = New Global.System.Data.DataColumn("PuertoPublico", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPuertoPublico = New Global.System.Data.DataColumn("PuertoPublico", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPuertoPublico)
             Me.columnLogin = New Global.System.Data.DataColumn("Login", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLogin)
@@ -474,7 +474,7 @@ Partial Public Class DsConfig_SyleNex
             MyBase.Columns.Add(Me.columnPedirPagarPorSeparado)
             Me.columnImagenPortada = New Global.System.Data.DataColumn("ImagenPortada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImagenPortada)
-            Me.columnRadioPermitido = New Global.System.Data.DataColumn("RadioPermitido", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnRadioPermitido = New Global.System.Data.DataColumn("RadioPermitido", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRadioPermitido)
             Me.columnUrl_ConcidionesCompra = New Global.System.Data.DataColumn("Url_ConcidionesCompra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUrl_ConcidionesCompra)
@@ -482,7 +482,7 @@ Partial Public Class DsConfig_SyleNex
             MyBase.Columns.Add(Me.columnForma_Pago)
             Me.columnPermitirPagarPorPartes = New Global.System.Data.DataColumn("PermitirPagarPorPartes", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPermitirPagarPorPartes)
-            Me.columnTipo_Funcionamiento = New Global.System.Data.DataColumn("Tipo_Funcionamiento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipo_Funcionamiento = New Global.System.Data.DataColumn("Tipo_Funcionamiento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Funcionamiento)
             Me.columnActivarModoTest = New Global.System.Data.DataColumn("ActivarModoTest", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnActivarModoTest)
@@ -657,10 +657,10 @@ Partial Public Class DsConfig_SyleNex
             End Set
         End Property
 
-        Public Property Longitud() As String
+        Public Property Longitud() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_SyleNex.LongitudColumn),String)
+                    Return CType(Me(Me.tableConfig_SyleNex.LongitudColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Longitud' in table 'Config_SyleNex' is DBNull.", e)
                 End Try
@@ -670,10 +670,10 @@ Partial Public Class DsConfig_SyleNex
             End Set
         End Property
 
-        Public Property Latitud() As String
+        Public Property Latitud() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_SyleNex.LatitudColumn),String)
+                    Return CType(Me(Me.tableConfig_SyleNex.LatitudColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Latitud' in table 'Config_SyleNex' is DBNull.", e)
                 End Try
@@ -683,10 +683,10 @@ Partial Public Class DsConfig_SyleNex
             End Set
         End Property
 
-        Public Property PuertoPublico() As String
+        Public Property PuertoPublico() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_SyleNex.PuertoPublicoColumn),String)
+                    Return CType(Me(Me.tableConfig_SyleNex.PuertoPublicoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PuertoPublico' in table 'Config_SyleNex' is DBNull.", e)
                 End Try
@@ -761,10 +761,10 @@ Partial Public Class DsConfig_SyleNex
             End Set
         End Property
 
-        Public Property RadioPermitido() As String
+        Public Property RadioPermitido() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_SyleNex.RadioPermitidoColumn),String)
+                    Return CType(Me(Me.tableConfig_SyleNex.RadioPermitidoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'RadioPermitido' in table 'Config_SyleNex' is DBNull.", e)
                 End Try
@@ -800,10 +800,10 @@ Partial Public Class DsConfig_SyleNex
             End Set
         End Property
 
-        Public Property Tipo_Funcionamiento() As String
+        Public Property Tipo_Funcionamiento() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_SyleNex.Tipo_FuncionamientoColumn),String)
+                    Return CType(Me(Me.tableConfig_SyleNex.Tipo_FuncionamientoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Funcionamiento' in table 'Config_SyleNex' is DBNull.", e)
                 End Try

@@ -370,7 +370,7 @@ Partial Public Class DsConfig_TraspasoHotel
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_TraspasoHotelRow(ByVal Terminal As Decimal, ByVal TipoTraspaso As String, ByVal Ruta As String, ByVal CodigoServicio As String, ByVal DescripcionServicio As String, ByVal CargarBaseTotal As String, ByVal Servidor As String, ByVal Puerto As Decimal, ByVal DesglosarBases As Boolean, ByVal Incluir_NumTicket_EnCargos As Boolean, ByVal ActivatOpcionFicheroHabitaciones As Boolean, ByVal RutaFicheroHabitaciones As String, ByVal AvisarPreguntarSiNoExisteFichero As Boolean, ByVal AvisarPreguntarSiNoExisteHabitacion As Boolean, ByVal AvisarPreguntarSiFechasNoValidas As Boolean, ByVal username As String, ByVal password As String, ByVal idClient As String, ByVal idEstablishment As String, ByVal DefaultProductionArea As String, ByVal ActivarLog As Boolean, ByVal Brimetia_user As String, ByVal Brimetia_password As String, ByVal Brimetia_URL As String, ByVal Brimetia_chainId As String, ByVal Brimetia_propertyId As String, ByVal Brimetia_productId As String, ByVal Brimetia_productIdname As String) As Config_TraspasoHotelRow
+        Public Overloads Function AddConfig_TraspasoHotelRow(ByVal Terminal As Decimal, ByVal TipoTraspaso As Decimal, ByVal Ruta As String, ByVal CodigoServicio As String, ByVal DescripcionServicio As String, ByVal CargarBaseTotal As Decimal, ByVal Servidor As String, ByVal Puerto As Decimal, ByVal DesglosarBases As Boolean, ByVal Incluir_NumTicket_EnCargos As Boolean, ByVal ActivatOpcionFicheroHabitaciones As Boolean, ByVal RutaFicheroHabitaciones As String, ByVal AvisarPreguntarSiNoExisteFichero As Boolean, ByVal AvisarPreguntarSiNoExisteHabitacion As Boolean, ByVal AvisarPreguntarSiFechasNoValidas As Boolean, ByVal username As String, ByVal password As String, ByVal idClient As String, ByVal idEstablishment As String, ByVal DefaultProductionArea As String, ByVal ActivarLog As Boolean, ByVal Brimetia_user As String, ByVal Brimetia_password As String, ByVal Brimetia_URL As String, ByVal Brimetia_chainId As Decimal, ByVal Brimetia_propertyId As Decimal, ByVal Brimetia_productId As Decimal, ByVal Brimetia_productIdname As String) As Config_TraspasoHotelRow
             Dim rowConfig_TraspasoHotelRow As Config_TraspasoHotelRow = CType(Me.NewRow,Config_TraspasoHotelRow)
             Dim columnValuesArray() As Object = New Object() {Terminal, TipoTraspaso, Ruta, CodigoServicio, DescripcionServicio, CargarBaseTotal, Servidor, Puerto, DesglosarBases, Incluir_NumTicket_EnCargos, ActivatOpcionFicheroHabitaciones, RutaFicheroHabitaciones, AvisarPreguntarSiNoExisteFichero, AvisarPreguntarSiNoExisteHabitacion, AvisarPreguntarSiFechasNoValidas, username, password, idClient, idEstablishment, DefaultProductionArea, ActivarLog, Brimetia_user, Brimetia_password, Brimetia_URL, Brimetia_chainId, Brimetia_propertyId, Brimetia_productId, Brimetia_productIdname}
             rowConfig_TraspasoHotelRow.ItemArray = columnValuesArray
@@ -426,7 +426,7 @@ Partial Public Class DsConfig_TraspasoHotel
         Private Sub InitClass()
             Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerminal)
-            Me.columnTipoTraspaso = New Global.System.Data.DataColumn("TipoTraspaso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipoTraspaso = New Global.System.Data.DataColumn("TipoTraspaso", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipoTraspaso)
             Me.columnRuta = New Global.System.Data.DataColumn("Ruta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuta)
@@ -434,7 +434,7 @@ Partial Public Class DsConfig_TraspasoHotel
             MyBase.Columns.Add(Me.columnCodigoServicio)
             Me.columnDescripcionServicio = New Global.System.Data.DataColumn("DescripcionServicio", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcionServicio)
-            Me.columnCargarBaseTotal = New Global.System.Data.DataColumn("CargarBaseTotal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCargarBaseTotal = New Global.System.Data.DataColumn("CargarBaseTotal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCargarBaseTotal)
             Me.columnServidor = New Global.System.Data.DataColumn("Servidor", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnServidor)
@@ -472,11 +472,11 @@ Partial Public Class DsConfig_TraspasoHotel
             MyBase.Columns.Add(Me.columnBrimetia_password)
             Me.columnBrimetia_URL = New Global.System.Data.DataColumn("Brimetia_URL", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBrimetia_URL)
-            Me.columnBrimetia_chainId = New Global.System.Data.DataColumn("Brimetia_chainId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBrimetia_chainId = New Global.System.Data.DataColumn("Brimetia_chainId", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBrimetia_chainId)
-            Me.columnBrimetia_propertyId = New Global.System.Data.DataColumn("Brimetia_propertyId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBrimetia_propertyId = New Global.System.Data.DataColumn("Brimetia_propertyId", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBrimetia_propertyId)
-            Me.columnBrimetia_productId = New Global.System.Data.DataColumn("Brimetia_productId", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnBrimetia_productId = New Global.System.Data.DataColumn("Brimetia_productId", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBrimetia_productId)
             Me.columnBrimetia_productIdname = New Global.System.Data.DataColumn("Brimetia_productIdname", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBrimetia_productIdname)
@@ -778,10 +778,10 @@ Partial Public Class DsConfig_TraspasoHotel
             End Set
         End Property
 
-        Public Property Brimetia_chainId() As String
+        Public Property Brimetia_chainId() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_TraspasoHotel.Brimetia_chainIdColumn),String)
+                    Return CType(Me(Me.tableConfig_TraspasoHotel.Brimetia_chainIdColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Brimetia_chainId' in table 'Config_TraspasoHotel' is DBNull.", e)
                 End Try
@@ -791,10 +791,10 @@ Partial Public Class DsConfig_TraspasoHotel
             End Set
         End Property
 
-        Public Property Brimetia_propertyId() As String
+        Public Property Brimetia_propertyId() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_TraspasoHotel.Brimetia_propertyIdColumn),String)
+                    Return CType(Me(Me.tableConfig_TraspasoHotel.Brimetia_propertyIdColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Brimetia_propertyId' in table 'Config_TraspasoHotel' is DBNull.", e)
                 End Try
@@ -804,10 +804,10 @@ Partial Public Class DsConfig_TraspasoHotel
             End Set
         End Property
 
-        Public Property Brimetia_productId() As String
+        Public Property Brimetia_productId() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_TraspasoHotel.Brimetia_productIdColumn),String)
+                    Return CType(Me(Me.tableConfig_TraspasoHotel.Brimetia_productIdColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Brimetia_productId' in table 'Config_TraspasoHotel' is DBNull.", e)
                 End Try

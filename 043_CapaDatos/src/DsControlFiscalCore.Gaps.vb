@@ -248,7 +248,7 @@ Partial Public Class DsControlFiscalCore
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddCFCoreChainingRow(ByVal ID As Integer, ByVal InstallationID As String, ByVal SellerNIF As String, ByVal PreviousDocSeriesNumber As String, ByVal PreviousDocSeries As String, ByVal PreviousDocNumber As Integer, ByVal PreviousDocIssueDate As Integer, ByVal PreviousDocHash As String) As CFCoreChainingRow
+        Public Overloads Function AddCFCoreChainingRow(ByVal ID As Integer, ByVal InstallationID As String, ByVal SellerNIF As String, ByVal PreviousDocSeriesNumber As String, ByVal PreviousDocSeries As String, ByVal PreviousDocNumber As Integer, ByVal PreviousDocIssueDate As Date, ByVal PreviousDocHash As String) As CFCoreChainingRow
             Dim rowCFCoreChainingRow As CFCoreChainingRow = CType(Me.NewRow,CFCoreChainingRow)
             Dim columnValuesArray() As Object = New Object() {ID, InstallationID, SellerNIF, PreviousDocSeriesNumber, PreviousDocSeries, PreviousDocNumber, PreviousDocIssueDate, PreviousDocHash}
             rowCFCoreChainingRow.ItemArray = columnValuesArray
@@ -290,7 +290,7 @@ Partial Public Class DsControlFiscalCore
             MyBase.Columns.Add(Me.columnPreviousDocSeries)
             Me.columnPreviousDocNumber = New Global.System.Data.DataColumn("PreviousDocNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPreviousDocNumber)
-            Me.columnPreviousDocIssueDate = New Global.System.Data.DataColumn("PreviousDocIssueDate", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPreviousDocIssueDate = New Global.System.Data.DataColumn("PreviousDocIssueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPreviousDocIssueDate)
             Me.columnPreviousDocHash = New Global.System.Data.DataColumn("PreviousDocHash", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPreviousDocHash)
@@ -1157,7 +1157,7 @@ Partial Public Class DsControlFiscalCore
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddCFCoreTaxRegistryRow(ByVal ID As Integer, ByVal Pending As Boolean, ByVal SellerNIF As String, ByVal OwnerID As String, ByVal InstallationID As String, ByVal FiscalControlVersionID As Integer, ByVal TestMode As Boolean, ByVal TaxSendingMode As Integer, ByVal RequirementCode As String, ByVal IsCanceled As Boolean, ByVal DelayedSend As Boolean, ByVal ExternalSync As Boolean, ByVal InvoiceSeriesNumber As String, ByVal InvoiceSeries As String, ByVal InvoiceNumber As Integer, ByVal GenerationDateTime As Date, ByVal GenerationOffsetHours As Integer, ByVal XmlZipRegistry() As Byte, ByVal Hash As String, ByVal QR As String, ByVal DocumentIdentifier As String, ByVal DocumentIdentifierSub1 As String, ByVal DocumentIdentifierSub2 As String, ByVal CloudStatus As Integer, ByVal CloudPresentationDate As Integer, ByVal CloudTrackingCode As String, ByVal CloudErrorCode As String, ByVal CloudErrorMessage As String, ByVal CloudDuplicateId As String, ByVal PreviousDocSeriesNumber As String, ByVal PreviousDocSeries As String, ByVal PreviousDocNumber As Integer, ByVal PreviousDocIssueDate As Integer, ByVal PreviousDocHash As String, ByVal Corrections As String, ByVal Extension() As Byte, ByVal FCR As Boolean, ByVal Importe As Decimal, ByVal Cuota As Decimal) As CFCoreTaxRegistryRow
+        Public Overloads Function AddCFCoreTaxRegistryRow(ByVal ID As Integer, ByVal Pending As Boolean, ByVal SellerNIF As String, ByVal OwnerID As String, ByVal InstallationID As String, ByVal FiscalControlVersionID As Integer, ByVal TestMode As Boolean, ByVal TaxSendingMode As Integer, ByVal RequirementCode As String, ByVal IsCanceled As Boolean, ByVal DelayedSend As Boolean, ByVal ExternalSync As Boolean, ByVal InvoiceSeriesNumber As String, ByVal InvoiceSeries As String, ByVal InvoiceNumber As Integer, ByVal GenerationDateTime As Date, ByVal GenerationOffsetHours As Integer, ByVal XmlZipRegistry() As Byte, ByVal Hash As String, ByVal QR As String, ByVal DocumentIdentifier As String, ByVal DocumentIdentifierSub1 As String, ByVal DocumentIdentifierSub2 As String, ByVal CloudStatus As Integer, ByVal CloudPresentationDate As Date, ByVal CloudTrackingCode As String, ByVal CloudErrorCode As String, ByVal CloudErrorMessage As String, ByVal CloudDuplicateId As String, ByVal PreviousDocSeriesNumber As String, ByVal PreviousDocSeries As String, ByVal PreviousDocNumber As Integer, ByVal PreviousDocIssueDate As Date, ByVal PreviousDocHash As String, ByVal Corrections As String, ByVal Extension() As Byte, ByVal FCR As Boolean, ByVal Importe As Decimal, ByVal Cuota As Decimal) As CFCoreTaxRegistryRow
             Dim rowCFCoreTaxRegistryRow As CFCoreTaxRegistryRow = CType(Me.NewRow,CFCoreTaxRegistryRow)
             Dim columnValuesArray() As Object = New Object() {ID, Pending, SellerNIF, OwnerID, InstallationID, FiscalControlVersionID, TestMode, TaxSendingMode, RequirementCode, IsCanceled, DelayedSend, ExternalSync, InvoiceSeriesNumber, InvoiceSeries, InvoiceNumber, GenerationDateTime, GenerationOffsetHours, XmlZipRegistry, Hash, QR, DocumentIdentifier, DocumentIdentifierSub1, DocumentIdentifierSub2, CloudStatus, CloudPresentationDate, CloudTrackingCode, CloudErrorCode, CloudErrorMessage, CloudDuplicateId, PreviousDocSeriesNumber, PreviousDocSeries, PreviousDocNumber, PreviousDocIssueDate, PreviousDocHash, Corrections, Extension, FCR, Importe, Cuota}
             rowCFCoreTaxRegistryRow.ItemArray = columnValuesArray
@@ -1266,7 +1266,7 @@ Partial Public Class DsControlFiscalCore
             MyBase.Columns.Add(Me.columnDocumentIdentifierSub2)
             Me.columnCloudStatus = New Global.System.Data.DataColumn("CloudStatus", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCloudStatus)
-            Me.columnCloudPresentationDate = New Global.System.Data.DataColumn("CloudPresentationDate", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCloudPresentationDate = New Global.System.Data.DataColumn("CloudPresentationDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCloudPresentationDate)
             Me.columnCloudTrackingCode = New Global.System.Data.DataColumn("CloudTrackingCode", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCloudTrackingCode)
@@ -1282,7 +1282,7 @@ Partial Public Class DsControlFiscalCore
             MyBase.Columns.Add(Me.columnPreviousDocSeries)
             Me.columnPreviousDocNumber = New Global.System.Data.DataColumn("PreviousDocNumber", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPreviousDocNumber)
-            Me.columnPreviousDocIssueDate = New Global.System.Data.DataColumn("PreviousDocIssueDate", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPreviousDocIssueDate = New Global.System.Data.DataColumn("PreviousDocIssueDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPreviousDocIssueDate)
             Me.columnPreviousDocHash = New Global.System.Data.DataColumn("PreviousDocHash", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPreviousDocHash)

@@ -442,7 +442,7 @@ Partial Public Class DsConversionDatos
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddSeriesV2Row(ByVal Serie As String, ByVal Descripcion As String, ByVal Contador_Pedidos_Compra As String, ByVal Contador_Albaranes_Compras As String, ByVal Contador_Facturas_Compra As String, ByVal Contadores_Presupuestos_Venta As String, ByVal Contadores_Pedidos_Venta As String, ByVal Contadores_Albaranes_Venta As String, ByVal Contadores_Facturas_Venta As String, ByVal Iva_Incluidor_Venta As Boolean, ByVal Iva_Articulo_o_Iva_Cliente_Ventas As String, ByVal Num_Copias_Facturas_Ventas As String, ByVal Disenyos_Presupuestos_Venta As String, ByVal Disenyos_Pedidos_Venta As String, ByVal Disenyos_Albaranes_Venta As String, ByVal Disenyos_Facturas_Venta As String, ByVal Permitir_Procesar_PresupuestosDeUnaSerie_A_PedidosDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_PresupuestosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_PedidosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_AlbaranesDeUnaSerie_A_FacturasDeOtraSerie_Ventas As Boolean, ByVal Permitir_Retroceder_Facturas_Venta As Boolean, ByVal Cambiar_Presupuestos_De_Serie_Ventas As Boolean, ByVal Cambiar_Pedidos_De_Serie_Ventas As Boolean, ByVal Cambiar_Albaranes_De_Serie_Ventas As Boolean, ByVal Cambiar_Pedidos_De_Serie_Compras As Boolean, ByVal Cambiar_Albaranes_De_Serie_Compras As Boolean, ByVal Recibir_Presupuestos_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Pedidos_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Albaranes_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Pedidos_De_Otra_Serie_Compras As Boolean, ByVal Recibir_Albaranes_De_Otra_Serie_Compras As Boolean, ByVal Nombre_Empresa As String, ByVal Nombre_Comercial As String, ByVal Direccion As String, ByVal Poblacion As String, ByVal Nif As String, ByVal Telefonos As String) As SeriesV2Row
+        Public Overloads Function AddSeriesV2Row(ByVal Serie As String, ByVal Descripcion As String, ByVal Contador_Pedidos_Compra As Decimal, ByVal Contador_Albaranes_Compras As Decimal, ByVal Contador_Facturas_Compra As Decimal, ByVal Contadores_Presupuestos_Venta As Decimal, ByVal Contadores_Pedidos_Venta As Decimal, ByVal Contadores_Albaranes_Venta As Decimal, ByVal Contadores_Facturas_Venta As Decimal, ByVal Iva_Incluidor_Venta As Boolean, ByVal Iva_Articulo_o_Iva_Cliente_Ventas As Decimal, ByVal Num_Copias_Facturas_Ventas As Decimal, ByVal Disenyos_Presupuestos_Venta As String, ByVal Disenyos_Pedidos_Venta As String, ByVal Disenyos_Albaranes_Venta As String, ByVal Disenyos_Facturas_Venta As String, ByVal Permitir_Procesar_PresupuestosDeUnaSerie_A_PedidosDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_PresupuestosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_PedidosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_AlbaranesDeUnaSerie_A_FacturasDeOtraSerie_Ventas As Boolean, ByVal Permitir_Retroceder_Facturas_Venta As Boolean, ByVal Cambiar_Presupuestos_De_Serie_Ventas As Boolean, ByVal Cambiar_Pedidos_De_Serie_Ventas As Boolean, ByVal Cambiar_Albaranes_De_Serie_Ventas As Boolean, ByVal Cambiar_Pedidos_De_Serie_Compras As Boolean, ByVal Cambiar_Albaranes_De_Serie_Compras As Boolean, ByVal Recibir_Presupuestos_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Pedidos_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Albaranes_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Pedidos_De_Otra_Serie_Compras As Boolean, ByVal Recibir_Albaranes_De_Otra_Serie_Compras As Boolean, ByVal Nombre_Empresa As String, ByVal Nombre_Comercial As String, ByVal Direccion As String, ByVal Poblacion As String, ByVal Nif As String, ByVal Telefonos As String) As SeriesV2Row
             Dim rowSeriesV2Row As SeriesV2Row = CType(Me.NewRow,SeriesV2Row)
             Dim columnValuesArray() As Object = New Object() {Serie, Descripcion, Contador_Pedidos_Compra, Contador_Albaranes_Compras, Contador_Facturas_Compra, Contadores_Presupuestos_Venta, Contadores_Pedidos_Venta, Contadores_Albaranes_Venta, Contadores_Facturas_Venta, Iva_Incluidor_Venta, Iva_Articulo_o_Iva_Cliente_Ventas, Num_Copias_Facturas_Ventas, Disenyos_Presupuestos_Venta, Disenyos_Pedidos_Venta, Disenyos_Albaranes_Venta, Disenyos_Facturas_Venta, Permitir_Procesar_PresupuestosDeUnaSerie_A_PedidosDeOtraSerie_Ventas, Permitir_Procesar_PresupuestosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas, Permitir_Procesar_PedidosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas, Permitir_Procesar_AlbaranesDeUnaSerie_A_FacturasDeOtraSerie_Ventas, Permitir_Retroceder_Facturas_Venta, Cambiar_Presupuestos_De_Serie_Ventas, Cambiar_Pedidos_De_Serie_Ventas, Cambiar_Albaranes_De_Serie_Ventas, Cambiar_Pedidos_De_Serie_Compras, Cambiar_Albaranes_De_Serie_Compras, Recibir_Presupuestos_De_Otra_Serie_Ventas, Recibir_Pedidos_De_Otra_Serie_Ventas, Recibir_Albaranes_De_Otra_Serie_Ventas, Recibir_Pedidos_De_Otra_Serie_Compras, Recibir_Albaranes_De_Otra_Serie_Compras, Nombre_Empresa, Nombre_Comercial, Direccion, Poblacion, Nif, Telefonos}
             rowSeriesV2Row.ItemArray = columnValuesArray
@@ -509,25 +509,25 @@ Partial Public Class DsConversionDatos
             MyBase.Columns.Add(Me.columnSerie)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnContador_Pedidos_Compra = New Global.System.Data.DataColumn("Contador_Pedidos_Compra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContador_Pedidos_Compra = New Global.System.Data.DataColumn("Contador_Pedidos_Compra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContador_Pedidos_Compra)
-            Me.columnContador_Albaranes_Compras = New Global.System.Data.DataColumn("Contador_Albaranes_Compras", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContador_Albaranes_Compras = New Global.System.Data.DataColumn("Contador_Albaranes_Compras", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContador_Albaranes_Compras)
-            Me.columnContador_Facturas_Compra = New Global.System.Data.DataColumn("Contador_Facturas_Compra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContador_Facturas_Compra = New Global.System.Data.DataColumn("Contador_Facturas_Compra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContador_Facturas_Compra)
-            Me.columnContadores_Presupuestos_Venta = New Global.System.Data.DataColumn("Contadores_Presupuestos_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Presupuestos_Venta = New Global.System.Data.DataColumn("Contadores_Presupuestos_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Presupuestos_Venta)
-            Me.columnContadores_Pedidos_Venta = New Global.System.Data.DataColumn("Contadores_Pedidos_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Pedidos_Venta = New Global.System.Data.DataColumn("Contadores_Pedidos_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Pedidos_Venta)
-            Me.columnContadores_Albaranes_Venta = New Global.System.Data.DataColumn("Contadores_Albaranes_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Albaranes_Venta = New Global.System.Data.DataColumn("Contadores_Albaranes_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Albaranes_Venta)
-            Me.columnContadores_Facturas_Venta = New Global.System.Data.DataColumn("Contadores_Facturas_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Facturas_Venta = New Global.System.Data.DataColumn("Contadores_Facturas_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Facturas_Venta)
             Me.columnIva_Incluidor_Venta = New Global.System.Data.DataColumn("Iva_Incluidor_Venta", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIva_Incluidor_Venta)
-            Me.columnIva_Articulo_o_Iva_Cliente_Ventas = New Global.System.Data.DataColumn("Iva_Articulo_o_Iva_Cliente_Ventas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIva_Articulo_o_Iva_Cliente_Ventas = New Global.System.Data.DataColumn("Iva_Articulo_o_Iva_Cliente_Ventas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIva_Articulo_o_Iva_Cliente_Ventas)
-            Me.columnNum_Copias_Facturas_Ventas = New Global.System.Data.DataColumn("Num_Copias_Facturas_Ventas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNum_Copias_Facturas_Ventas = New Global.System.Data.DataColumn("Num_Copias_Facturas_Ventas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNum_Copias_Facturas_Ventas)
             Me.columnDisenyos_Presupuestos_Venta = New Global.System.Data.DataColumn("Disenyos_Presupuestos_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDisenyos_Presupuestos_Venta)
@@ -656,10 +656,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Contador_Pedidos_Compra() As String
+        Public Property Contador_Pedidos_Compra() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Contador_Pedidos_CompraColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Contador_Pedidos_CompraColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contador_Pedidos_Compra' in table 'SeriesV2' is DBNull.", e)
                 End Try
@@ -669,10 +669,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Contador_Albaranes_Compras() As String
+        Public Property Contador_Albaranes_Compras() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Contador_Albaranes_ComprasColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Contador_Albaranes_ComprasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contador_Albaranes_Compras' in table 'SeriesV2' is DBNull.", e)
                 End Try
@@ -682,10 +682,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Contador_Facturas_Compra() As String
+        Public Property Contador_Facturas_Compra() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Contador_Facturas_CompraColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Contador_Facturas_CompraColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contador_Facturas_Compra' in table 'SeriesV2' is DBNull.", e)
                 End Try
@@ -695,10 +695,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Contadores_Presupuestos_Venta() As String
+        Public Property Contadores_Presupuestos_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Contadores_Presupuestos_VentaColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Contadores_Presupuestos_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Presupuestos_Venta' in table 'SeriesV2' is DBNull.", e)
                 End Try
@@ -708,10 +708,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Contadores_Pedidos_Venta() As String
+        Public Property Contadores_Pedidos_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Contadores_Pedidos_VentaColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Contadores_Pedidos_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Pedidos_Venta' in table 'SeriesV2' is DBNull.", e)
                 End Try
@@ -721,10 +721,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Contadores_Albaranes_Venta() As String
+        Public Property Contadores_Albaranes_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Contadores_Albaranes_VentaColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Contadores_Albaranes_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Albaranes_Venta' in table 'SeriesV2' is DBNull.", e)
                 End Try
@@ -734,10 +734,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Contadores_Facturas_Venta() As String
+        Public Property Contadores_Facturas_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Contadores_Facturas_VentaColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Contadores_Facturas_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Facturas_Venta' in table 'SeriesV2' is DBNull.", e)
                 End Try
@@ -760,10 +760,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Iva_Articulo_o_Iva_Cliente_Ventas() As String
+        Public Property Iva_Articulo_o_Iva_Cliente_Ventas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Iva_Articulo_o_Iva_Cliente_VentasColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Iva_Articulo_o_Iva_Cliente_VentasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Iva_Articulo_o_Iva_Cliente_Ventas' in table 'SeriesV2' is DBNull.", e)
                 End Try
@@ -773,10 +773,10 @@ Partial Public Class DsConversionDatos
             End Set
         End Property
 
-        Public Property Num_Copias_Facturas_Ventas() As String
+        Public Property Num_Copias_Facturas_Ventas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeriesV2.Num_Copias_Facturas_VentasColumn),String)
+                    Return CType(Me(Me.tableSeriesV2.Num_Copias_Facturas_VentasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Copias_Facturas_Ventas' in table 'SeriesV2' is DBNull.", e)
                 End Try

@@ -194,7 +194,7 @@ Partial Public Class DsCoverManager
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_CoverManagerRow(ByVal Codigo As Decimal, ByVal RestaurantID As String, ByVal Codigo_Articulo_Apertura As String, ByVal Codigo_FP_Cobros As String, ByVal SalonPorDefecto As String, ByVal IntentarAsociarAClienteBDP As Boolean) As Config_CoverManagerRow
+        Public Overloads Function AddConfig_CoverManagerRow(ByVal Codigo As Decimal, ByVal RestaurantID As String, ByVal Codigo_Articulo_Apertura As Decimal, ByVal Codigo_FP_Cobros As Decimal, ByVal SalonPorDefecto As Decimal, ByVal IntentarAsociarAClienteBDP As Boolean) As Config_CoverManagerRow
             Dim rowConfig_CoverManagerRow As Config_CoverManagerRow = CType(Me.NewRow,Config_CoverManagerRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, RestaurantID, Codigo_Articulo_Apertura, Codigo_FP_Cobros, SalonPorDefecto, IntentarAsociarAClienteBDP}
             rowConfig_CoverManagerRow.ItemArray = columnValuesArray
@@ -230,11 +230,11 @@ Partial Public Class DsCoverManager
             MyBase.Columns.Add(Me.columnCodigo)
             Me.columnRestaurantID = New Global.System.Data.DataColumn("RestaurantID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRestaurantID)
-            Me.columnCodigo_Articulo_Apertura = New Global.System.Data.DataColumn("Codigo_Articulo_Apertura", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodigo_Articulo_Apertura = New Global.System.Data.DataColumn("Codigo_Articulo_Apertura", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo_Articulo_Apertura)
-            Me.columnCodigo_FP_Cobros = New Global.System.Data.DataColumn("Codigo_FP_Cobros", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodigo_FP_Cobros = New Global.System.Data.DataColumn("Codigo_FP_Cobros", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo_FP_Cobros)
-            Me.columnSalonPorDefecto = New Global.System.Data.DataColumn("SalonPorDefecto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSalonPorDefecto = New Global.System.Data.DataColumn("SalonPorDefecto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSalonPorDefecto)
             Me.columnIntentarAsociarAClienteBDP = New Global.System.Data.DataColumn("IntentarAsociarAClienteBDP", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIntentarAsociarAClienteBDP)
@@ -315,10 +315,10 @@ Partial Public Class DsCoverManager
             End Set
         End Property
 
-        Public Property Codigo_Articulo_Apertura() As String
+        Public Property Codigo_Articulo_Apertura() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_CoverManager.Codigo_Articulo_AperturaColumn),String)
+                    Return CType(Me(Me.tableConfig_CoverManager.Codigo_Articulo_AperturaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Articulo_Apertura' in table 'Config_CoverManager' is DBNull.", e)
                 End Try
@@ -328,10 +328,10 @@ Partial Public Class DsCoverManager
             End Set
         End Property
 
-        Public Property Codigo_FP_Cobros() As String
+        Public Property Codigo_FP_Cobros() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_CoverManager.Codigo_FP_CobrosColumn),String)
+                    Return CType(Me(Me.tableConfig_CoverManager.Codigo_FP_CobrosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_FP_Cobros' in table 'Config_CoverManager' is DBNull.", e)
                 End Try
@@ -341,10 +341,10 @@ Partial Public Class DsCoverManager
             End Set
         End Property
 
-        Public Property SalonPorDefecto() As String
+        Public Property SalonPorDefecto() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_CoverManager.SalonPorDefectoColumn),String)
+                    Return CType(Me(Me.tableConfig_CoverManager.SalonPorDefectoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'SalonPorDefecto' in table 'Config_CoverManager' is DBNull.", e)
                 End Try

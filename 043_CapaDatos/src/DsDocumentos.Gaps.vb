@@ -5222,7 +5222,7 @@ Partial Public Class DsDocumentos
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddDocumentos_PagosRow(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Forma_Pago As Decimal, ByVal Importe_Pago As String, ByVal Fecha_Pago As Date, ByVal TPV_Pago As String, ByVal Pago_Aplazado As Boolean, ByVal Cobro_De_Remesa_Pago As Boolean, ByVal IdPago As String, ByVal Estado As Integer, ByVal Empleado As Decimal, ByVal Entregado As Decimal, ByVal Cambio As Decimal, ByVal MetaInfo As String, ByVal Origen As Integer, ByVal Devolucion As Integer) As Documentos_PagosRow
+        Public Overloads Function AddDocumentos_PagosRow(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Forma_Pago As Decimal, ByVal Importe_Pago As Decimal, ByVal Fecha_Pago As Date, ByVal TPV_Pago As Decimal, ByVal Pago_Aplazado As Boolean, ByVal Cobro_De_Remesa_Pago As Boolean, ByVal IdPago As String, ByVal Estado As Integer, ByVal Empleado As Decimal, ByVal Entregado As Decimal, ByVal Cambio As Decimal, ByVal MetaInfo As String, ByVal Origen As Integer, ByVal Devolucion As Integer) As Documentos_PagosRow
             Dim rowDocumentos_PagosRow As Documentos_PagosRow = CType(Me.NewRow,Documentos_PagosRow)
             Dim columnValuesArray() As Object = New Object() {Serie, Numero, Linea, Forma_Pago, Importe_Pago, Fecha_Pago, TPV_Pago, Pago_Aplazado, Cobro_De_Remesa_Pago, IdPago, Estado, Empleado, Entregado, Cambio, MetaInfo, Origen, Devolucion}
             rowDocumentos_PagosRow.ItemArray = columnValuesArray
@@ -5273,11 +5273,11 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnLinea)
             Me.columnForma_Pago = New Global.System.Data.DataColumn("Forma_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnForma_Pago)
-            Me.columnImporte_Pago = New Global.System.Data.DataColumn("Importe_Pago", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImporte_Pago = New Global.System.Data.DataColumn("Importe_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImporte_Pago)
             Me.columnFecha_Pago = New Global.System.Data.DataColumn("Fecha_Pago", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFecha_Pago)
-            Me.columnTPV_Pago = New Global.System.Data.DataColumn("TPV_Pago", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTPV_Pago = New Global.System.Data.DataColumn("TPV_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTPV_Pago)
             Me.columnPago_Aplazado = New Global.System.Data.DataColumn("Pago_Aplazado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPago_Aplazado)
@@ -5404,10 +5404,10 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property Importe_Pago() As String
+        Public Property Importe_Pago() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableDocumentos_Pagos.Importe_PagoColumn),String)
+                    Return CType(Me(Me.tableDocumentos_Pagos.Importe_PagoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Importe_Pago' in table 'Documentos_Pagos' is DBNull.", e)
                 End Try
@@ -5430,10 +5430,10 @@ Partial Public Class DsDocumentos
             End Set
         End Property
 
-        Public Property TPV_Pago() As String
+        Public Property TPV_Pago() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableDocumentos_Pagos.TPV_PagoColumn),String)
+                    Return CType(Me(Me.tableDocumentos_Pagos.TPV_PagoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'TPV_Pago' in table 'Documentos_Pagos' is DBNull.", e)
                 End Try

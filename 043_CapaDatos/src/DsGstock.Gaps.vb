@@ -194,7 +194,7 @@ Partial Public Class DsGstock
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_GstockRow(ByVal Codigo As Decimal, ByVal Client_id As String, ByVal Client_secret As String, ByVal FechaInicial As Date, ByVal FechaSync As Date, ByVal SubirDatosTiempoReal As Integer) As Config_GstockRow
+        Public Overloads Function AddConfig_GstockRow(ByVal Codigo As Decimal, ByVal Client_id As String, ByVal Client_secret As String, ByVal FechaInicial As Date, ByVal FechaSync As Date, ByVal SubirDatosTiempoReal As Boolean) As Config_GstockRow
             Dim rowConfig_GstockRow As Config_GstockRow = CType(Me.NewRow,Config_GstockRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Client_id, Client_secret, FechaInicial, FechaSync, SubirDatosTiempoReal}
             rowConfig_GstockRow.ItemArray = columnValuesArray
@@ -236,7 +236,7 @@ Partial Public Class DsGstock
             MyBase.Columns.Add(Me.columnFechaInicial)
             Me.columnFechaSync = New Global.System.Data.DataColumn("FechaSync", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFechaSync)
-            Me.columnSubirDatosTiempoReal = New Global.System.Data.DataColumn("SubirDatosTiempoReal", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnSubirDatosTiempoReal = New Global.System.Data.DataColumn("SubirDatosTiempoReal", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSubirDatosTiempoReal)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
             Me.columnCodigo.AllowDBNull = false

@@ -242,7 +242,7 @@ Partial Public Class DsGuardarropaTPV
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddPerchaRow(ByVal Guardarropa_Codigo As String, ByVal Numero As Decimal, ByVal Ocupada As Boolean, ByVal DocSerie As String, ByVal DocTipo As String, ByVal DocNumero As Decimal, ByVal DocTerminal As String, ByVal DocFecha As Date, ByVal DocLinea As Decimal, ByVal FechaYHora As Date, ByVal NumImpresiones As String, ByVal Numero_Prendas As Decimal) As PerchaRow
+        Public Overloads Function AddPerchaRow(ByVal Guardarropa_Codigo As Decimal, ByVal Numero As Decimal, ByVal Ocupada As Boolean, ByVal DocSerie As String, ByVal DocTipo As Decimal, ByVal DocNumero As Decimal, ByVal DocTerminal As Decimal, ByVal DocFecha As Date, ByVal DocLinea As Decimal, ByVal FechaYHora As Date, ByVal NumImpresiones As Decimal, ByVal Numero_Prendas As Decimal) As PerchaRow
             Dim rowPerchaRow As PerchaRow = CType(Me.NewRow,PerchaRow)
             Dim columnValuesArray() As Object = New Object() {Guardarropa_Codigo, Numero, Ocupada, DocSerie, DocTipo, DocNumero, DocTerminal, DocFecha, DocLinea, FechaYHora, NumImpresiones, Numero_Prendas}
             rowPerchaRow.ItemArray = columnValuesArray
@@ -250,7 +250,7 @@ Partial Public Class DsGuardarropaTPV
             Return rowPerchaRow
         End Function
 
-        Public Function FindByGuardarropa_CodigoNumero(ByVal Guardarropa_Codigo As String, ByVal Numero As Decimal) As PerchaRow
+        Public Function FindByGuardarropa_CodigoNumero(ByVal Guardarropa_Codigo As Decimal, ByVal Numero As Decimal) As PerchaRow
             Return CType(Me.Rows.Find(New Object() {Guardarropa_Codigo, Numero}),PerchaRow)
         End Function
 
@@ -280,7 +280,7 @@ Partial Public Class DsGuardarropaTPV
         End Sub
 
         Private Sub InitClass()
-            Me.columnGuardarropa_Codigo = New Global.System.Data.DataColumn("Guardarropa_Codigo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnGuardarropa_Codigo = New Global.System.Data.DataColumn("Guardarropa_Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGuardarropa_Codigo)
             Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumero)
@@ -288,11 +288,11 @@ Partial Public Class DsGuardarropaTPV
             MyBase.Columns.Add(Me.columnOcupada)
             Me.columnDocSerie = New Global.System.Data.DataColumn("DocSerie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDocSerie)
-            Me.columnDocTipo = New Global.System.Data.DataColumn("DocTipo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDocTipo = New Global.System.Data.DataColumn("DocTipo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDocTipo)
             Me.columnDocNumero = New Global.System.Data.DataColumn("DocNumero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDocNumero)
-            Me.columnDocTerminal = New Global.System.Data.DataColumn("DocTerminal", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnDocTerminal = New Global.System.Data.DataColumn("DocTerminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDocTerminal)
             Me.columnDocFecha = New Global.System.Data.DataColumn("DocFecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDocFecha)
@@ -300,7 +300,7 @@ Partial Public Class DsGuardarropaTPV
             MyBase.Columns.Add(Me.columnDocLinea)
             Me.columnFechaYHora = New Global.System.Data.DataColumn("FechaYHora", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFechaYHora)
-            Me.columnNumImpresiones = New Global.System.Data.DataColumn("NumImpresiones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNumImpresiones = New Global.System.Data.DataColumn("NumImpresiones", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumImpresiones)
             Me.columnNumero_Prendas = New Global.System.Data.DataColumn("Numero_Prendas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumero_Prendas)
@@ -382,10 +382,10 @@ Partial Public Class DsGuardarropaTPV
             End Set
         End Property
 
-        Public Property NumImpresiones() As String
+        Public Property NumImpresiones() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePercha.NumImpresionesColumn),String)
+                    Return CType(Me(Me.tablePercha.NumImpresionesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NumImpresiones' in table 'Percha' is DBNull.", e)
                 End Try

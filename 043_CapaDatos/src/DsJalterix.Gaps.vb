@@ -250,7 +250,7 @@ Partial Public Class DsJalterix
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfig_JalterixRow(ByVal Codigo As Decimal, ByVal ActivarJalterix As Boolean, ByVal IdEstablecimiento As String, ByVal PluRegalo1 As String, ByVal PluRegalo2 As String, ByVal PluRegalo3 As String, ByVal PluRegalo4 As String, ByVal PluRegalo5 As String, ByVal PluRegalo6 As String, ByVal PluRegalo7 As String, ByVal PluRegalo8 As String, ByVal PluRegalo9 As String, ByVal PluRegalo10 As String) As Config_JalterixRow
+        Public Overloads Function AddConfig_JalterixRow(ByVal Codigo As Decimal, ByVal ActivarJalterix As Boolean, ByVal IdEstablecimiento As String, ByVal PluRegalo1 As Decimal, ByVal PluRegalo2 As Decimal, ByVal PluRegalo3 As Decimal, ByVal PluRegalo4 As Decimal, ByVal PluRegalo5 As Decimal, ByVal PluRegalo6 As Decimal, ByVal PluRegalo7 As Decimal, ByVal PluRegalo8 As Decimal, ByVal PluRegalo9 As Decimal, ByVal PluRegalo10 As Decimal) As Config_JalterixRow
             Dim rowConfig_JalterixRow As Config_JalterixRow = CType(Me.NewRow,Config_JalterixRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, ActivarJalterix, IdEstablecimiento, PluRegalo1, PluRegalo2, PluRegalo3, PluRegalo4, PluRegalo5, PluRegalo6, PluRegalo7, PluRegalo8, PluRegalo9, PluRegalo10}
             rowConfig_JalterixRow.ItemArray = columnValuesArray
@@ -295,25 +295,25 @@ Partial Public Class DsJalterix
             MyBase.Columns.Add(Me.columnActivarJalterix)
             Me.columnIdEstablecimiento = New Global.System.Data.DataColumn("IdEstablecimiento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIdEstablecimiento)
-            Me.columnPluRegalo1 = New Global.System.Data.DataColumn("PluRegalo1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo1 = New Global.System.Data.DataColumn("PluRegalo1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo1)
-            Me.columnPluRegalo2 = New Global.System.Data.DataColumn("PluRegalo2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo2 = New Global.System.Data.DataColumn("PluRegalo2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo2)
-            Me.columnPluRegalo3 = New Global.System.Data.DataColumn("PluRegalo3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo3 = New Global.System.Data.DataColumn("PluRegalo3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo3)
-            Me.columnPluRegalo4 = New Global.System.Data.DataColumn("PluRegalo4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo4 = New Global.System.Data.DataColumn("PluRegalo4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo4)
-            Me.columnPluRegalo5 = New Global.System.Data.DataColumn("PluRegalo5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo5 = New Global.System.Data.DataColumn("PluRegalo5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo5)
-            Me.columnPluRegalo6 = New Global.System.Data.DataColumn("PluRegalo6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo6 = New Global.System.Data.DataColumn("PluRegalo6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo6)
-            Me.columnPluRegalo7 = New Global.System.Data.DataColumn("PluRegalo7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo7 = New Global.System.Data.DataColumn("PluRegalo7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo7)
-            Me.columnPluRegalo8 = New Global.System.Data.DataColumn("PluRegalo8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo8 = New Global.System.Data.DataColumn("PluRegalo8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo8)
-            Me.columnPluRegalo9 = New Global.System.Data.DataColumn("PluRegalo9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo9 = New Global.System.Data.DataColumn("PluRegalo9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo9)
-            Me.columnPluRegalo10 = New Global.System.Data.DataColumn("PluRegalo10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPluRegalo10 = New Global.System.Data.DataColumn("PluRegalo10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPluRegalo10)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
             Me.columnCodigo.AllowDBNull = false
@@ -405,10 +405,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo1() As String
+        Public Property PluRegalo1() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo1Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo1Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo1' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -418,10 +418,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo2() As String
+        Public Property PluRegalo2() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo2Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo2Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo2' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -431,10 +431,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo3() As String
+        Public Property PluRegalo3() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo3Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo3Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo3' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -444,10 +444,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo4() As String
+        Public Property PluRegalo4() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo4Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo4Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo4' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -457,10 +457,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo5() As String
+        Public Property PluRegalo5() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo5Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo5Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo5' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -470,10 +470,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo6() As String
+        Public Property PluRegalo6() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo6Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo6Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo6' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -483,10 +483,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo7() As String
+        Public Property PluRegalo7() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo7Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo7Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo7' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -496,10 +496,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo8() As String
+        Public Property PluRegalo8() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo8Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo8Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo8' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -509,10 +509,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo9() As String
+        Public Property PluRegalo9() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo9Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo9Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo9' in table 'Config_Jalterix' is DBNull.", e)
                 End Try
@@ -522,10 +522,10 @@ Partial Public Class DsJalterix
             End Set
         End Property
 
-        Public Property PluRegalo10() As String
+        Public Property PluRegalo10() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo10Column),String)
+                    Return CType(Me(Me.tableConfig_Jalterix.PluRegalo10Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'PluRegalo10' in table 'Config_Jalterix' is DBNull.", e)
                 End Try

@@ -442,7 +442,7 @@ Partial Public Class DsMoneda
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddMonedasRow(ByVal Codigo As Decimal, ByVal Moneda1 As String, ByVal Moneda2 As String, ByVal Moneda3 As String, ByVal Moneda4 As String, ByVal Moneda5 As String, ByVal Moneda6 As String, ByVal Moneda7 As String, ByVal Moneda8 As String, ByVal Moneda9 As String, ByVal Moneda10 As String, ByVal Moneda11 As String, ByVal Moneda12 As String, ByVal Moneda13 As String, ByVal Moneda14 As String, ByVal Moneda15 As String, ByVal Moneda16 As String, ByVal Moneda17 As String, ByVal Moneda18 As String, ByVal Unidad_Multiplicar1 As String, ByVal Unidad_Multiplicar2 As String, ByVal Unidad_Multiplicar3 As String, ByVal Unidad_Multiplicar4 As String, ByVal Unidad_Multiplicar5 As String, ByVal Unidad_Multiplicar6 As String, ByVal Unidad_Multiplicar7 As String, ByVal Unidad_Multiplicar8 As String, ByVal Unidad_Multiplicar9 As String, ByVal Unidad_Multiplicar10 As String, ByVal Unidad_Multiplicar11 As String, ByVal Unidad_Multiplicar12 As String, ByVal Unidad_Multiplicar13 As String, ByVal Unidad_Multiplicar14 As String, ByVal Unidad_Multiplicar15 As String, ByVal Unidad_Multiplicar16 As String, ByVal Unidad_Multiplicar17 As String, ByVal Unidad_Multiplicar18 As String) As MonedasRow
+        Public Overloads Function AddMonedasRow(ByVal Codigo As Decimal, ByVal Moneda1 As String, ByVal Moneda2 As String, ByVal Moneda3 As String, ByVal Moneda4 As String, ByVal Moneda5 As String, ByVal Moneda6 As String, ByVal Moneda7 As String, ByVal Moneda8 As String, ByVal Moneda9 As String, ByVal Moneda10 As String, ByVal Moneda11 As String, ByVal Moneda12 As String, ByVal Moneda13 As String, ByVal Moneda14 As String, ByVal Moneda15 As String, ByVal Moneda16 As String, ByVal Moneda17 As String, ByVal Moneda18 As String, ByVal Unidad_Multiplicar1 As Decimal, ByVal Unidad_Multiplicar2 As Decimal, ByVal Unidad_Multiplicar3 As Decimal, ByVal Unidad_Multiplicar4 As Decimal, ByVal Unidad_Multiplicar5 As Decimal, ByVal Unidad_Multiplicar6 As Decimal, ByVal Unidad_Multiplicar7 As Decimal, ByVal Unidad_Multiplicar8 As Decimal, ByVal Unidad_Multiplicar9 As Decimal, ByVal Unidad_Multiplicar10 As Decimal, ByVal Unidad_Multiplicar11 As Decimal, ByVal Unidad_Multiplicar12 As Decimal, ByVal Unidad_Multiplicar13 As Decimal, ByVal Unidad_Multiplicar14 As Decimal, ByVal Unidad_Multiplicar15 As Decimal, ByVal Unidad_Multiplicar16 As Decimal, ByVal Unidad_Multiplicar17 As Decimal, ByVal Unidad_Multiplicar18 As Decimal) As MonedasRow
             Dim rowMonedasRow As MonedasRow = CType(Me.NewRow,MonedasRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Moneda1, Moneda2, Moneda3, Moneda4, Moneda5, Moneda6, Moneda7, Moneda8, Moneda9, Moneda10, Moneda11, Moneda12, Moneda13, Moneda14, Moneda15, Moneda16, Moneda17, Moneda18, Unidad_Multiplicar1, Unidad_Multiplicar2, Unidad_Multiplicar3, Unidad_Multiplicar4, Unidad_Multiplicar5, Unidad_Multiplicar6, Unidad_Multiplicar7, Unidad_Multiplicar8, Unidad_Multiplicar9, Unidad_Multiplicar10, Unidad_Multiplicar11, Unidad_Multiplicar12, Unidad_Multiplicar13, Unidad_Multiplicar14, Unidad_Multiplicar15, Unidad_Multiplicar16, Unidad_Multiplicar17, Unidad_Multiplicar18}
             rowMonedasRow.ItemArray = columnValuesArray
@@ -543,41 +543,41 @@ Partial Public Class DsMoneda
             MyBase.Columns.Add(Me.columnMoneda17)
             Me.columnMoneda18 = New Global.System.Data.DataColumn("Moneda18", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMoneda18)
-            Me.columnUnidad_Multiplicar1 = New Global.System.Data.DataColumn("Unidad_Multiplicar1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar1 = New Global.System.Data.DataColumn("Unidad_Multiplicar1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar1)
-            Me.columnUnidad_Multiplicar2 = New Global.System.Data.DataColumn("Unidad_Multiplicar2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar2 = New Global.System.Data.DataColumn("Unidad_Multiplicar2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar2)
-            Me.columnUnidad_Multiplicar3 = New Global.System.Data.DataColumn("Unidad_Multiplicar3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar3 = New Global.System.Data.DataColumn("Unidad_Multiplicar3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar3)
-            Me.columnUnidad_Multiplicar4 = New Global.System.Data.DataColumn("Unidad_Multiplicar4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar4 = New Global.System.Data.DataColumn("Unidad_Multiplicar4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar4)
-            Me.columnUnidad_Multiplicar5 = New Global.System.Data.DataColumn("Unidad_Multiplicar5", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar5 = New Global.System.Data.DataColumn("Unidad_Multiplicar5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar5)
-            Me.columnUnidad_Multiplicar6 = New Global.System.Data.DataColumn("Unidad_Multiplicar6", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar6 = New Global.System.Data.DataColumn("Unidad_Multiplicar6", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar6)
-            Me.columnUnidad_Multiplicar7 = New Global.System.Data.DataColumn("Unidad_Multiplicar7", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar7 = New Global.System.Data.DataColumn("Unidad_Multiplicar7", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar7)
-            Me.columnUnidad_Multiplicar8 = New Global.System.Data.DataColumn("Unidad_Multiplicar8", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar8 = New Global.System.Data.DataColumn("Unidad_Multiplicar8", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar8)
-            Me.columnUnidad_Multiplicar9 = New Global.System.Data.DataColumn("Unidad_Multiplicar9", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar9 = New Global.System.Data.DataColumn("Unidad_Multiplicar9", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar9)
-            Me.columnUnidad_Multiplicar10 = New Global.System.Data.DataColumn("Unidad_Multiplicar10", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar10 = New Global.System.Data.DataColumn("Unidad_Multiplicar10", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar10)
-            Me.columnUnidad_Multiplicar11 = New Global.System.Data.DataColumn("Unidad_Multiplicar11", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar11 = New Global.System.Data.DataColumn("Unidad_Multiplicar11", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar11)
-            Me.columnUnidad_Multiplicar12 = New Global.System.Data.DataColumn("Unidad_Multiplicar12", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar12 = New Global.System.Data.DataColumn("Unidad_Multiplicar12", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar12)
-            Me.columnUnidad_Multiplicar13 = New Global.System.Data.DataColumn("Unidad_Multiplicar13", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar13 = New Global.System.Data.DataColumn("Unidad_Multiplicar13", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar13)
-            Me.columnUnidad_Multiplicar14 = New Global.System.Data.DataColumn("Unidad_Multiplicar14", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar14 = New Global.System.Data.DataColumn("Unidad_Multiplicar14", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar14)
-            Me.columnUnidad_Multiplicar15 = New Global.System.Data.DataColumn("Unidad_Multiplicar15", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar15 = New Global.System.Data.DataColumn("Unidad_Multiplicar15", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar15)
-            Me.columnUnidad_Multiplicar16 = New Global.System.Data.DataColumn("Unidad_Multiplicar16", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar16 = New Global.System.Data.DataColumn("Unidad_Multiplicar16", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar16)
-            Me.columnUnidad_Multiplicar17 = New Global.System.Data.DataColumn("Unidad_Multiplicar17", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar17 = New Global.System.Data.DataColumn("Unidad_Multiplicar17", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar17)
-            Me.columnUnidad_Multiplicar18 = New Global.System.Data.DataColumn("Unidad_Multiplicar18", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUnidad_Multiplicar18 = New Global.System.Data.DataColumn("Unidad_Multiplicar18", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidad_Multiplicar18)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
             Me.columnCodigo.AllowDBNull = false
@@ -877,10 +877,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar1() As String
+        Public Property Unidad_Multiplicar1() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar1Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar1Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar1' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -890,10 +890,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar2() As String
+        Public Property Unidad_Multiplicar2() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar2Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar2Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar2' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -903,10 +903,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar3() As String
+        Public Property Unidad_Multiplicar3() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar3Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar3Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar3' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -916,10 +916,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar4() As String
+        Public Property Unidad_Multiplicar4() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar4Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar4Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar4' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -929,10 +929,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar5() As String
+        Public Property Unidad_Multiplicar5() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar5Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar5Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar5' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -942,10 +942,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar6() As String
+        Public Property Unidad_Multiplicar6() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar6Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar6Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar6' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -955,10 +955,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar7() As String
+        Public Property Unidad_Multiplicar7() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar7Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar7Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar7' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -968,10 +968,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar8() As String
+        Public Property Unidad_Multiplicar8() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar8Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar8Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar8' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -981,10 +981,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar9() As String
+        Public Property Unidad_Multiplicar9() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar9Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar9Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar9' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -994,10 +994,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar10() As String
+        Public Property Unidad_Multiplicar10() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar10Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar10Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar10' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -1007,10 +1007,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar11() As String
+        Public Property Unidad_Multiplicar11() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar11Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar11Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar11' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -1020,10 +1020,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar12() As String
+        Public Property Unidad_Multiplicar12() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar12Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar12Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar12' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -1033,10 +1033,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar13() As String
+        Public Property Unidad_Multiplicar13() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar13Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar13Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar13' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -1046,10 +1046,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar14() As String
+        Public Property Unidad_Multiplicar14() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar14Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar14Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar14' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -1059,10 +1059,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar15() As String
+        Public Property Unidad_Multiplicar15() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar15Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar15Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar15' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -1072,10 +1072,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar16() As String
+        Public Property Unidad_Multiplicar16() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar16Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar16Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar16' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -1085,10 +1085,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar17() As String
+        Public Property Unidad_Multiplicar17() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar17Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar17Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar17' in table 'Monedas' is DBNull.", e)
                 End Try
@@ -1098,10 +1098,10 @@ Partial Public Class DsMoneda
             End Set
         End Property
 
-        Public Property Unidad_Multiplicar18() As String
+        Public Property Unidad_Multiplicar18() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar18Column),String)
+                    Return CType(Me(Me.tableMonedas.Unidad_Multiplicar18Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Unidad_Multiplicar18' in table 'Monedas' is DBNull.", e)
                 End Try

@@ -1599,7 +1599,7 @@ Partial Public Class DsPerfilDeEmpaquetado
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddHistorico_BalanzasEmpaquetadoRow(ByVal Num_Movimiento As String, ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Hora As Date, ByVal Codigo_Articulo As Decimal, ByVal Desc_Articulo As String, ByVal Peso As Decimal, ByVal Precio_Kilo As Decimal, ByVal Importe_Total As Decimal, ByVal Tara As Decimal, ByVal Num_Transaccion As String, ByVal Empaquetado_Autoventa As String, ByVal NumeroEtiquetas As Integer) As Historico_BalanzasEmpaquetadoRow
+        Public Overloads Function AddHistorico_BalanzasEmpaquetadoRow(ByVal Num_Movimiento As Decimal, ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Hora As Date, ByVal Codigo_Articulo As Decimal, ByVal Desc_Articulo As String, ByVal Peso As Decimal, ByVal Precio_Kilo As Decimal, ByVal Importe_Total As Decimal, ByVal Tara As Decimal, ByVal Num_Transaccion As String, ByVal Empaquetado_Autoventa As String, ByVal NumeroEtiquetas As Decimal) As Historico_BalanzasEmpaquetadoRow
             Dim rowHistorico_BalanzasEmpaquetadoRow As Historico_BalanzasEmpaquetadoRow = CType(Me.NewRow,Historico_BalanzasEmpaquetadoRow)
             Dim columnValuesArray() As Object = New Object() {Num_Movimiento, Terminal, Fecha, Hora, Codigo_Articulo, Desc_Articulo, Peso, Precio_Kilo, Importe_Total, Tara, Num_Transaccion, Empaquetado_Autoventa, NumeroEtiquetas}
             rowHistorico_BalanzasEmpaquetadoRow.ItemArray = columnValuesArray
@@ -1607,7 +1607,7 @@ Partial Public Class DsPerfilDeEmpaquetado
             Return rowHistorico_BalanzasEmpaquetadoRow
         End Function
 
-        Public Function FindByNum_Movimiento(ByVal Num_Movimiento As String) As Historico_BalanzasEmpaquetadoRow
+        Public Function FindByNum_Movimiento(ByVal Num_Movimiento As Decimal) As Historico_BalanzasEmpaquetadoRow
             Return CType(Me.Rows.Find(New Object() {Num_Movimiento}),Historico_BalanzasEmpaquetadoRow)
         End Function
 
@@ -1638,7 +1638,7 @@ Partial Public Class DsPerfilDeEmpaquetado
         End Sub
 
         Private Sub InitClass()
-            Me.columnNum_Movimiento = New Global.System.Data.DataColumn("Num_Movimiento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNum_Movimiento = New Global.System.Data.DataColumn("Num_Movimiento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNum_Movimiento)
             Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerminal)
@@ -1662,7 +1662,7 @@ Partial Public Class DsPerfilDeEmpaquetado
             MyBase.Columns.Add(Me.columnNum_Transaccion)
             Me.columnEmpaquetado_Autoventa = New Global.System.Data.DataColumn("Empaquetado_Autoventa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEmpaquetado_Autoventa)
-            Me.columnNumeroEtiquetas = New Global.System.Data.DataColumn("NumeroEtiquetas", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNumeroEtiquetas = New Global.System.Data.DataColumn("NumeroEtiquetas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumeroEtiquetas)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNum_Movimiento}, true))
             Me.columnNum_Movimiento.AllowDBNull = false
@@ -1806,10 +1806,10 @@ Partial Public Class DsPerfilDeEmpaquetado
             End Set
         End Property
 
-        Public Property NumeroEtiquetas() As Integer
+        Public Property NumeroEtiquetas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableHistorico_BalanzasEmpaquetado.NumeroEtiquetasColumn),Integer)
+                    Return CType(Me(Me.tableHistorico_BalanzasEmpaquetado.NumeroEtiquetasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'NumeroEtiquetas' in table 'Historico_BalanzasEmpaquetado' is DBNull.", e)
                 End Try

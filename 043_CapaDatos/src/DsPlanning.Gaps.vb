@@ -468,7 +468,7 @@ Partial Public Class DsPlanning
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddPlanning_CitaRow(ByVal CodPlanning As Decimal, ByVal LinHorario As Decimal, ByVal LinServicioEmpleado As Decimal, ByVal Fecha As Date, ByVal CodEmpleado As Decimal, ByVal CodCliente As Decimal, ByVal NombreCliente As String, ByVal LinHorarioFin As Decimal, ByVal Bloqueado As Boolean, ByVal LinServicioEmpleadoFin As String, ByVal Descripcion As String, ByVal Traspasada_A_Comanda As Boolean, ByVal Es_Bloqueo_Empleado As Boolean) As Planning_CitaRow
+        Public Overloads Function AddPlanning_CitaRow(ByVal CodPlanning As Decimal, ByVal LinHorario As Decimal, ByVal LinServicioEmpleado As Decimal, ByVal Fecha As Date, ByVal CodEmpleado As Decimal, ByVal CodCliente As Decimal, ByVal NombreCliente As String, ByVal LinHorarioFin As Decimal, ByVal Bloqueado As Boolean, ByVal LinServicioEmpleadoFin As Decimal, ByVal Descripcion As String, ByVal Traspasada_A_Comanda As Boolean, ByVal Es_Bloqueo_Empleado As Boolean) As Planning_CitaRow
             Dim rowPlanning_CitaRow As Planning_CitaRow = CType(Me.NewRow,Planning_CitaRow)
             Dim columnValuesArray() As Object = New Object() {CodPlanning, LinHorario, LinServicioEmpleado, Fecha, CodEmpleado, CodCliente, NombreCliente, LinHorarioFin, Bloqueado, LinServicioEmpleadoFin, Descripcion, Traspasada_A_Comanda, Es_Bloqueo_Empleado}
             rowPlanning_CitaRow.ItemArray = columnValuesArray
@@ -525,7 +525,7 @@ Partial Public Class DsPlanning
             MyBase.Columns.Add(Me.columnLinHorarioFin)
             Me.columnBloqueado = New Global.System.Data.DataColumn("Bloqueado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBloqueado)
-            Me.columnLinServicioEmpleadoFin = New Global.System.Data.DataColumn("LinServicioEmpleadoFin", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnLinServicioEmpleadoFin = New Global.System.Data.DataColumn("LinServicioEmpleadoFin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinServicioEmpleadoFin)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
@@ -704,10 +704,10 @@ Partial Public Class DsPlanning
             End Set
         End Property
 
-        Public Property LinServicioEmpleadoFin() As String
+        Public Property LinServicioEmpleadoFin() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePlanning_Cita.LinServicioEmpleadoFinColumn),String)
+                    Return CType(Me(Me.tablePlanning_Cita.LinServicioEmpleadoFinColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'LinServicioEmpleadoFin' in table 'Planning_Cita' is DBNull.", e)
                 End Try
@@ -1481,7 +1481,7 @@ Partial Public Class DsPlanning
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddPlanning_Cita_ArticuloRow(ByVal CodPlanning As Decimal, ByVal LinHorario As Decimal, ByVal LinServicioEmpleado As Decimal, ByVal Fecha As Date, ByVal Linea As Decimal, ByVal Unidades As Decimal, ByVal CodArticulo As String, ByVal Descripcion As String) As Planning_Cita_ArticuloRow
+        Public Overloads Function AddPlanning_Cita_ArticuloRow(ByVal CodPlanning As Decimal, ByVal LinHorario As Decimal, ByVal LinServicioEmpleado As Decimal, ByVal Fecha As Date, ByVal Linea As Decimal, ByVal Unidades As Decimal, ByVal CodArticulo As Decimal, ByVal Descripcion As String) As Planning_Cita_ArticuloRow
             Dim rowPlanning_Cita_ArticuloRow As Planning_Cita_ArticuloRow = CType(Me.NewRow,Planning_Cita_ArticuloRow)
             Dim columnValuesArray() As Object = New Object() {CodPlanning, LinHorario, LinServicioEmpleado, Fecha, Linea, Unidades, CodArticulo, Descripcion}
             rowPlanning_Cita_ArticuloRow.ItemArray = columnValuesArray
@@ -1527,7 +1527,7 @@ Partial Public Class DsPlanning
             MyBase.Columns.Add(Me.columnLinea)
             Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidades)
-            Me.columnCodArticulo = New Global.System.Data.DataColumn("CodArticulo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodArticulo = New Global.System.Data.DataColumn("CodArticulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodArticulo)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
@@ -1664,10 +1664,10 @@ Partial Public Class DsPlanning
             End Set
         End Property
 
-        Public Property CodArticulo() As String
+        Public Property CodArticulo() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tablePlanning_Cita_Articulo.CodArticuloColumn),String)
+                    Return CType(Me(Me.tablePlanning_Cita_Articulo.CodArticuloColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CodArticulo' in table 'Planning_Cita_Articulo' is DBNull.", e)
                 End Try

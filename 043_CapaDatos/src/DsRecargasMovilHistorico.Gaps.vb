@@ -250,7 +250,7 @@ Partial Public Class DsRecargasMovilHistorico
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddRecargasMovil_HistoricoRow(ByVal Terminal As Decimal, ByVal Movimiento As Decimal, ByVal Operacion As String, ByVal Fecha As Date, ByVal Operador As String, ByVal Telefono As String, ByVal Importe As Decimal, ByVal Referencia As String, ByVal ReferenciaLocal As String, ByVal ReferenciaLocalCliente As String, ByVal ReferenciaAnul As String, ByVal Telefono_ATC As String, ByVal Anulada As Boolean) As RecargasMovil_HistoricoRow
+        Public Overloads Function AddRecargasMovil_HistoricoRow(ByVal Terminal As Decimal, ByVal Movimiento As Decimal, ByVal Operacion As Decimal, ByVal Fecha As Date, ByVal Operador As Decimal, ByVal Telefono As String, ByVal Importe As Decimal, ByVal Referencia As String, ByVal ReferenciaLocal As String, ByVal ReferenciaLocalCliente As String, ByVal ReferenciaAnul As String, ByVal Telefono_ATC As String, ByVal Anulada As Boolean) As RecargasMovil_HistoricoRow
             Dim rowRecargasMovil_HistoricoRow As RecargasMovil_HistoricoRow = CType(Me.NewRow,RecargasMovil_HistoricoRow)
             Dim columnValuesArray() As Object = New Object() {Terminal, Movimiento, Operacion, Fecha, Operador, Telefono, Importe, Referencia, ReferenciaLocal, ReferenciaLocalCliente, ReferenciaAnul, Telefono_ATC, Anulada}
             rowRecargasMovil_HistoricoRow.ItemArray = columnValuesArray
@@ -293,11 +293,11 @@ Partial Public Class DsRecargasMovilHistorico
             MyBase.Columns.Add(Me.columnTerminal)
             Me.columnMovimiento = New Global.System.Data.DataColumn("Movimiento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMovimiento)
-            Me.columnOperacion = New Global.System.Data.DataColumn("Operacion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOperacion = New Global.System.Data.DataColumn("Operacion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOperacion)
             Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFecha)
-            Me.columnOperador = New Global.System.Data.DataColumn("Operador", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnOperador = New Global.System.Data.DataColumn("Operador", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOperador)
             Me.columnTelefono = New Global.System.Data.DataColumn("Telefono", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTelefono)
@@ -380,10 +380,10 @@ Partial Public Class DsRecargasMovilHistorico
             End Set
         End Property
 
-        Public Property Operacion() As String
+        Public Property Operacion() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableRecargasMovil_Historico.OperacionColumn),String)
+                    Return CType(Me(Me.tableRecargasMovil_Historico.OperacionColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Operacion' in table 'RecargasMovil_Historico' is DBNull.", e)
                 End Try

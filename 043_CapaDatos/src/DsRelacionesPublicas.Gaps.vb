@@ -226,7 +226,7 @@ Partial Public Class DsRelacionesPublicas
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddRelaciones_PublicasRow(ByVal Codigo As Decimal, ByVal Nombre As String, ByVal Direccion As String, ByVal Codigo_Postal As String, ByVal Poblacion As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Nif As String, ByVal Comision As String, ByVal Observaciones As String) As Relaciones_PublicasRow
+        Public Overloads Function AddRelaciones_PublicasRow(ByVal Codigo As Decimal, ByVal Nombre As String, ByVal Direccion As String, ByVal Codigo_Postal As String, ByVal Poblacion As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Nif As String, ByVal Comision As Decimal, ByVal Observaciones As String) As Relaciones_PublicasRow
             Dim rowRelaciones_PublicasRow As Relaciones_PublicasRow = CType(Me.NewRow,Relaciones_PublicasRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Nombre, Direccion, Codigo_Postal, Poblacion, Telefono1, Telefono2, Nif, Comision, Observaciones}
             rowRelaciones_PublicasRow.ItemArray = columnValuesArray
@@ -278,7 +278,7 @@ Partial Public Class DsRelacionesPublicas
             MyBase.Columns.Add(Me.columnTelefono2)
             Me.columnNif = New Global.System.Data.DataColumn("Nif", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNif)
-            Me.columnComision = New Global.System.Data.DataColumn("Comision", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnComision = New Global.System.Data.DataColumn("Comision", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnComision)
             Me.columnObservaciones = New Global.System.Data.DataColumn("Observaciones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnObservaciones)
@@ -437,10 +437,10 @@ Partial Public Class DsRelacionesPublicas
             End Set
         End Property
 
-        Public Property Comision() As String
+        Public Property Comision() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableRelaciones_Publicas.ComisionColumn),String)
+                    Return CType(Me(Me.tableRelaciones_Publicas.ComisionColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Comision' in table 'Relaciones_Publicas' is DBNull.", e)
                 End Try

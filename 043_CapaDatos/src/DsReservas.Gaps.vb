@@ -604,7 +604,7 @@ Partial Public Class DsReservas
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddReservas_CabeceraRow(ByVal Codigo As Decimal, ByVal Turno As Decimal, ByVal DiaYHora As Date, ByVal Cliente As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Comensales As Decimal, ByVal Salon As Decimal, ByVal Notas As String, ByVal CodCliente As Integer) As Reservas_CabeceraRow
+        Public Overloads Function AddReservas_CabeceraRow(ByVal Codigo As Decimal, ByVal Turno As Decimal, ByVal DiaYHora As Date, ByVal Cliente As String, ByVal Telefono1 As String, ByVal Telefono2 As String, ByVal Comensales As Decimal, ByVal Salon As Decimal, ByVal Notas As String, ByVal CodCliente As Decimal) As Reservas_CabeceraRow
             Dim rowReservas_CabeceraRow As Reservas_CabeceraRow = CType(Me.NewRow,Reservas_CabeceraRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Turno, DiaYHora, Cliente, Telefono1, Telefono2, Comensales, Salon, Notas, CodCliente}
             rowReservas_CabeceraRow.ItemArray = columnValuesArray
@@ -658,7 +658,7 @@ Partial Public Class DsReservas
             MyBase.Columns.Add(Me.columnSalon)
             Me.columnNotas = New Global.System.Data.DataColumn("Notas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNotas)
-            Me.columnCodCliente = New Global.System.Data.DataColumn("CodCliente", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodCliente = New Global.System.Data.DataColumn("CodCliente", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodCliente)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
             Me.columnCodigo.AllowDBNull = false
@@ -815,10 +815,10 @@ Partial Public Class DsReservas
             End Set
         End Property
 
-        Public Property CodCliente() As Integer
+        Public Property CodCliente() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableReservas_Cabecera.CodClienteColumn),Integer)
+                    Return CType(Me(Me.tableReservas_Cabecera.CodClienteColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CodCliente' in table 'Reservas_Cabecera' is DBNull.", e)
                 End Try

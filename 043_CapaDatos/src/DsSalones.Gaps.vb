@@ -226,7 +226,7 @@ Partial Public Class DsSalones
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddSalonesRow(ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal Mesa_Inicial As String, ByVal Mesa_Final As String, ByVal Pedir_Comensales As Boolean, ByVal Recargo As Decimal, ByVal Entrada_Por_Neveles As String, ByVal Visualizacion_Por_Niveles As String, ByVal Usar_Solo_Mesas_Rango As String, ByVal Obligatorio_EntrarComensales As Boolean) As SalonesRow
+        Public Overloads Function AddSalonesRow(ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal Mesa_Inicial As Decimal, ByVal Mesa_Final As Decimal, ByVal Pedir_Comensales As Decimal, ByVal Recargo As Decimal, ByVal Entrada_Por_Neveles As Boolean, ByVal Visualizacion_Por_Niveles As Boolean, ByVal Usar_Solo_Mesas_Rango As Boolean, ByVal Obligatorio_EntrarComensales As Boolean) As SalonesRow
             Dim rowSalonesRow As SalonesRow = CType(Me.NewRow,SalonesRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion, Mesa_Inicial, Mesa_Final, Pedir_Comensales, Recargo, Entrada_Por_Neveles, Visualizacion_Por_Niveles, Usar_Solo_Mesas_Rango, Obligatorio_EntrarComensales}
             rowSalonesRow.ItemArray = columnValuesArray
@@ -266,19 +266,19 @@ Partial Public Class DsSalones
             MyBase.Columns.Add(Me.columnCodigo)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnMesa_Inicial = New Global.System.Data.DataColumn("Mesa_Inicial", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMesa_Inicial = New Global.System.Data.DataColumn("Mesa_Inicial", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMesa_Inicial)
-            Me.columnMesa_Final = New Global.System.Data.DataColumn("Mesa_Final", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnMesa_Final = New Global.System.Data.DataColumn("Mesa_Final", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMesa_Final)
-            Me.columnPedir_Comensales = New Global.System.Data.DataColumn("Pedir_Comensales", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnPedir_Comensales = New Global.System.Data.DataColumn("Pedir_Comensales", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPedir_Comensales)
             Me.columnRecargo = New Global.System.Data.DataColumn("Recargo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRecargo)
-            Me.columnEntrada_Por_Neveles = New Global.System.Data.DataColumn("Entrada_Por_Neveles", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEntrada_Por_Neveles = New Global.System.Data.DataColumn("Entrada_Por_Neveles", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEntrada_Por_Neveles)
-            Me.columnVisualizacion_Por_Niveles = New Global.System.Data.DataColumn("Visualizacion_Por_Niveles", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnVisualizacion_Por_Niveles = New Global.System.Data.DataColumn("Visualizacion_Por_Niveles", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVisualizacion_Por_Niveles)
-            Me.columnUsar_Solo_Mesas_Rango = New Global.System.Data.DataColumn("Usar_Solo_Mesas_Rango", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnUsar_Solo_Mesas_Rango = New Global.System.Data.DataColumn("Usar_Solo_Mesas_Rango", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUsar_Solo_Mesas_Rango)
             Me.columnObligatorio_EntrarComensales = New Global.System.Data.DataColumn("Obligatorio_EntrarComensales", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnObligatorio_EntrarComensales)
@@ -359,10 +359,10 @@ Partial Public Class DsSalones
             End Set
         End Property
 
-        Public Property Mesa_Inicial() As String
+        Public Property Mesa_Inicial() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSalones.Mesa_InicialColumn),String)
+                    Return CType(Me(Me.tableSalones.Mesa_InicialColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Mesa_Inicial' in table 'Salones' is DBNull.", e)
                 End Try
@@ -372,10 +372,10 @@ Partial Public Class DsSalones
             End Set
         End Property
 
-        Public Property Mesa_Final() As String
+        Public Property Mesa_Final() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSalones.Mesa_FinalColumn),String)
+                    Return CType(Me(Me.tableSalones.Mesa_FinalColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Mesa_Final' in table 'Salones' is DBNull.", e)
                 End Try
@@ -385,10 +385,10 @@ Partial Public Class DsSalones
             End Set
         End Property
 
-        Public Property Pedir_Comensales() As Boolean
+        Public Property Pedir_Comensales() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSalones.Pedir_ComensalesColumn),Boolean)
+                    Return CType(Me(Me.tableSalones.Pedir_ComensalesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Pedir_Comensales' in table 'Salones' is DBNull.", e)
                 End Try
@@ -411,10 +411,10 @@ Partial Public Class DsSalones
             End Set
         End Property
 
-        Public Property Entrada_Por_Neveles() As String
+        Public Property Entrada_Por_Neveles() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableSalones.Entrada_Por_NevelesColumn),String)
+                    Return CType(Me(Me.tableSalones.Entrada_Por_NevelesColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Entrada_Por_Neveles' in table 'Salones' is DBNull.", e)
                 End Try
@@ -424,10 +424,10 @@ Partial Public Class DsSalones
             End Set
         End Property
 
-        Public Property Visualizacion_Por_Niveles() As String
+        Public Property Visualizacion_Por_Niveles() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableSalones.Visualizacion_Por_NivelesColumn),String)
+                    Return CType(Me(Me.tableSalones.Visualizacion_Por_NivelesColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Visualizacion_Por_Niveles' in table 'Salones' is DBNull.", e)
                 End Try
@@ -437,10 +437,10 @@ Partial Public Class DsSalones
             End Set
         End Property
 
-        Public Property Usar_Solo_Mesas_Rango() As String
+        Public Property Usar_Solo_Mesas_Rango() As Boolean
             Get
                 Try 
-                    Return CType(Me(Me.tableSalones.Usar_Solo_Mesas_RangoColumn),String)
+                    Return CType(Me(Me.tableSalones.Usar_Solo_Mesas_RangoColumn),Boolean)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Usar_Solo_Mesas_Rango' in table 'Salones' is DBNull.", e)
                 End Try

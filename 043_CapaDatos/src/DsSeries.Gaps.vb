@@ -626,7 +626,7 @@ Partial Public Class DsSeries
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddSeriesRow(ByVal Serie As String, ByVal Descripcion As String, ByVal Contador_Pedidos_Compra As String, ByVal Contador_Albaranes_Compras As String, ByVal Contador_Facturas_Compra As String, ByVal Contadores_Presupuestos_Venta As String, ByVal Contadores_Pedidos_Venta As String, ByVal Contadores_Albaranes_Venta As String, ByVal Contadores_Facturas_Venta As String, ByVal Iva_Incluidor_Venta As Boolean, ByVal Iva_Articulo_o_Iva_Cliente_Ventas As String, ByVal Num_Copias_Facturas_Ventas As String, ByVal Disenyos_Presupuestos_Venta As String, ByVal Disenyos_Pedidos_Venta As String, ByVal Disenyos_Albaranes_Venta As String, ByVal Disenyos_Facturas_Venta As String, ByVal Permitir_Procesar_PresupuestosDeUnaSerie_A_PedidosDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_PresupuestosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_PedidosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_AlbaranesDeUnaSerie_A_FacturasDeOtraSerie_Ventas As Boolean, ByVal Cambiar_Presupuestos_De_Serie_Ventas As Boolean, ByVal Cambiar_Pedidos_De_Serie_Ventas As Boolean, ByVal Cambiar_Albaranes_De_Serie_Ventas As Boolean, ByVal Cambiar_Pedidos_De_Serie_Compras As Boolean, ByVal Cambiar_Albaranes_De_Serie_Compras As Boolean, ByVal Recibir_Presupuestos_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Pedidos_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Albaranes_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Pedidos_De_Otra_Serie_Compras As Boolean, ByVal Recibir_Albaranes_De_Otra_Serie_Compras As Boolean, ByVal Nombre_Empresa As String, ByVal Nombre_Comercial As String, ByVal Direccion As String, ByVal Poblacion As String, ByVal Nif As String, ByVal Telefonos As String, ByVal Disenyo_Albaranes_NOValorados_Venta As String, ByVal Disenyo_Recibos As String, ByVal Contadores_Pedidos_Programados As String, ByVal Serie_Para_Fra_Rectificativas As Boolean, ByVal Disenyos_Pedidos_Compra As String, ByVal Disenyo_Albaranes_Compra As String, ByVal Seleccionar_Disenyo_AlImprimir As Boolean, ByVal Almacen_Venta As String, ByVal Almacen_Compra As String, ByVal Avisar_Cambio_Precio_Compra As Boolean, ByVal Codigo_Iva As Decimal, ByVal Serie_Bloqueada_Para_Presupuestos_Venta As Boolean, ByVal Serie_Bloqueada_Para_Pedidos_Venta As Boolean, ByVal Serie_Bloqueada_Para_Albaranes_Venta As Boolean, ByVal Serie_Bloqueada_Para_Facturas_Venta As Boolean, ByVal Disenyo_RecibosSEPA As String, ByVal Comentario_Repeticion_FacturasVenta As String, ByVal CodSignaturaDigital As String, ByVal Serie_Bloqueada_Para_Pedidos_Compras As Boolean, ByVal Serie_Bloqueada_Para_Albaranes_Compras As Boolean, ByVal Serie_Bloqueada_Para_Facturas_Compras As Boolean, ByVal Serie_Inactiva As Boolean, ByVal VendedorNIF As String, ByVal Vencimientos_PorFechaFra_FechaOperacion As String) As SeriesRow
+        Public Overloads Function AddSeriesRow(ByVal Serie As String, ByVal Descripcion As String, ByVal Contador_Pedidos_Compra As Decimal, ByVal Contador_Albaranes_Compras As Decimal, ByVal Contador_Facturas_Compra As Decimal, ByVal Contadores_Presupuestos_Venta As Decimal, ByVal Contadores_Pedidos_Venta As Decimal, ByVal Contadores_Albaranes_Venta As Decimal, ByVal Contadores_Facturas_Venta As Decimal, ByVal Iva_Incluidor_Venta As Boolean, ByVal Iva_Articulo_o_Iva_Cliente_Ventas As Decimal, ByVal Num_Copias_Facturas_Ventas As Decimal, ByVal Disenyos_Presupuestos_Venta As String, ByVal Disenyos_Pedidos_Venta As String, ByVal Disenyos_Albaranes_Venta As String, ByVal Disenyos_Facturas_Venta As String, ByVal Permitir_Procesar_PresupuestosDeUnaSerie_A_PedidosDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_PresupuestosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_PedidosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas As Boolean, ByVal Permitir_Procesar_AlbaranesDeUnaSerie_A_FacturasDeOtraSerie_Ventas As Boolean, ByVal Cambiar_Presupuestos_De_Serie_Ventas As Boolean, ByVal Cambiar_Pedidos_De_Serie_Ventas As Boolean, ByVal Cambiar_Albaranes_De_Serie_Ventas As Boolean, ByVal Cambiar_Pedidos_De_Serie_Compras As Boolean, ByVal Cambiar_Albaranes_De_Serie_Compras As Boolean, ByVal Recibir_Presupuestos_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Pedidos_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Albaranes_De_Otra_Serie_Ventas As Boolean, ByVal Recibir_Pedidos_De_Otra_Serie_Compras As Boolean, ByVal Recibir_Albaranes_De_Otra_Serie_Compras As Boolean, ByVal Nombre_Empresa As String, ByVal Nombre_Comercial As String, ByVal Direccion As String, ByVal Poblacion As String, ByVal Nif As String, ByVal Telefonos As String, ByVal Disenyo_Albaranes_NOValorados_Venta As String, ByVal Disenyo_Recibos As String, ByVal Contadores_Pedidos_Programados As Decimal, ByVal Serie_Para_Fra_Rectificativas As Boolean, ByVal Disenyos_Pedidos_Compra As String, ByVal Disenyo_Albaranes_Compra As String, ByVal Seleccionar_Disenyo_AlImprimir As Boolean, ByVal Almacen_Venta As Decimal, ByVal Almacen_Compra As Decimal, ByVal Avisar_Cambio_Precio_Compra As Boolean, ByVal Codigo_Iva As Decimal, ByVal Serie_Bloqueada_Para_Presupuestos_Venta As Boolean, ByVal Serie_Bloqueada_Para_Pedidos_Venta As Boolean, ByVal Serie_Bloqueada_Para_Albaranes_Venta As Boolean, ByVal Serie_Bloqueada_Para_Facturas_Venta As Boolean, ByVal Disenyo_RecibosSEPA As String, ByVal Comentario_Repeticion_FacturasVenta As String, ByVal CodSignaturaDigital As Decimal, ByVal Serie_Bloqueada_Para_Pedidos_Compras As Boolean, ByVal Serie_Bloqueada_Para_Albaranes_Compras As Boolean, ByVal Serie_Bloqueada_Para_Facturas_Compras As Boolean, ByVal Serie_Inactiva As Boolean, ByVal VendedorNIF As String, ByVal Vencimientos_PorFechaFra_FechaOperacion As Decimal) As SeriesRow
             Dim rowSeriesRow As SeriesRow = CType(Me.NewRow,SeriesRow)
             Dim columnValuesArray() As Object = New Object() {Serie, Descripcion, Contador_Pedidos_Compra, Contador_Albaranes_Compras, Contador_Facturas_Compra, Contadores_Presupuestos_Venta, Contadores_Pedidos_Venta, Contadores_Albaranes_Venta, Contadores_Facturas_Venta, Iva_Incluidor_Venta, Iva_Articulo_o_Iva_Cliente_Ventas, Num_Copias_Facturas_Ventas, Disenyos_Presupuestos_Venta, Disenyos_Pedidos_Venta, Disenyos_Albaranes_Venta, Disenyos_Facturas_Venta, Permitir_Procesar_PresupuestosDeUnaSerie_A_PedidosDeOtraSerie_Ventas, Permitir_Procesar_PresupuestosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas, Permitir_Procesar_PedidosDeUnaSerie_A_AlbaranesDeOtraSerie_Ventas, Permitir_Procesar_AlbaranesDeUnaSerie_A_FacturasDeOtraSerie_Ventas, Cambiar_Presupuestos_De_Serie_Ventas, Cambiar_Pedidos_De_Serie_Ventas, Cambiar_Albaranes_De_Serie_Ventas, Cambiar_Pedidos_De_Serie_Compras, Cambiar_Albaranes_De_Serie_Compras, Recibir_Presupuestos_De_Otra_Serie_Ventas, Recibir_Pedidos_De_Otra_Serie_Ventas, Recibir_Albaranes_De_Otra_Serie_Ventas, Recibir_Pedidos_De_Otra_Serie_Compras, Recibir_Albaranes_De_Otra_Serie_Compras, Nombre_Empresa, Nombre_Comercial, Direccion, Poblacion, Nif, Telefonos, Disenyo_Albaranes_NOValorados_Venta, Disenyo_Recibos, Contadores_Pedidos_Programados, Serie_Para_Fra_Rectificativas, Disenyos_Pedidos_Compra, Disenyo_Albaranes_Compra, Seleccionar_Disenyo_AlImprimir, Almacen_Venta, Almacen_Compra, Avisar_Cambio_Precio_Compra, Codigo_Iva, Serie_Bloqueada_Para_Presupuestos_Venta, Serie_Bloqueada_Para_Pedidos_Venta, Serie_Bloqueada_Para_Albaranes_Venta, Serie_Bloqueada_Para_Facturas_Venta, Disenyo_RecibosSEPA, Comentario_Repeticion_FacturasVenta, CodSignaturaDigital, Serie_Bloqueada_Para_Pedidos_Compras, Serie_Bloqueada_Para_Albaranes_Compras, Serie_Bloqueada_Para_Facturas_Compras, Serie_Inactiva, VendedorNIF, Vencimientos_PorFechaFra_FechaOperacion}
             rowSeriesRow.ItemArray = columnValuesArray
@@ -716,25 +716,25 @@ Partial Public Class DsSeries
             MyBase.Columns.Add(Me.columnSerie)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnContador_Pedidos_Compra = New Global.System.Data.DataColumn("Contador_Pedidos_Compra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContador_Pedidos_Compra = New Global.System.Data.DataColumn("Contador_Pedidos_Compra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContador_Pedidos_Compra)
-            Me.columnContador_Albaranes_Compras = New Global.System.Data.DataColumn("Contador_Albaranes_Compras", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContador_Albaranes_Compras = New Global.System.Data.DataColumn("Contador_Albaranes_Compras", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContador_Albaranes_Compras)
-            Me.columnContador_Facturas_Compra = New Global.System.Data.DataColumn("Contador_Facturas_Compra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContador_Facturas_Compra = New Global.System.Data.DataColumn("Contador_Facturas_Compra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContador_Facturas_Compra)
-            Me.columnContadores_Presupuestos_Venta = New Global.System.Data.DataColumn("Contadores_Presupuestos_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Presupuestos_Venta = New Global.System.Data.DataColumn("Contadores_Presupuestos_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Presupuestos_Venta)
-            Me.columnContadores_Pedidos_Venta = New Global.System.Data.DataColumn("Contadores_Pedidos_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Pedidos_Venta = New Global.System.Data.DataColumn("Contadores_Pedidos_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Pedidos_Venta)
-            Me.columnContadores_Albaranes_Venta = New Global.System.Data.DataColumn("Contadores_Albaranes_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Albaranes_Venta = New Global.System.Data.DataColumn("Contadores_Albaranes_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Albaranes_Venta)
-            Me.columnContadores_Facturas_Venta = New Global.System.Data.DataColumn("Contadores_Facturas_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Facturas_Venta = New Global.System.Data.DataColumn("Contadores_Facturas_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Facturas_Venta)
             Me.columnIva_Incluidor_Venta = New Global.System.Data.DataColumn("Iva_Incluidor_Venta", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIva_Incluidor_Venta)
-            Me.columnIva_Articulo_o_Iva_Cliente_Ventas = New Global.System.Data.DataColumn("Iva_Articulo_o_Iva_Cliente_Ventas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnIva_Articulo_o_Iva_Cliente_Ventas = New Global.System.Data.DataColumn("Iva_Articulo_o_Iva_Cliente_Ventas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnIva_Articulo_o_Iva_Cliente_Ventas)
-            Me.columnNum_Copias_Facturas_Ventas = New Global.System.Data.DataColumn("Num_Copias_Facturas_Ventas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNum_Copias_Facturas_Ventas = New Global.System.Data.DataColumn("Num_Copias_Facturas_Ventas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNum_Copias_Facturas_Ventas)
             Me.columnDisenyos_Presupuestos_Venta = New Global.System.Data.DataColumn("Disenyos_Presupuestos_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDisenyos_Presupuestos_Venta)
@@ -788,7 +788,7 @@ Partial Public Class DsSeries
             MyBase.Columns.Add(Me.columnDisenyo_Albaranes_NOValorados_Venta)
             Me.columnDisenyo_Recibos = New Global.System.Data.DataColumn("Disenyo_Recibos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDisenyo_Recibos)
-            Me.columnContadores_Pedidos_Programados = New Global.System.Data.DataColumn("Contadores_Pedidos_Programados", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnContadores_Pedidos_Programados = New Global.System.Data.DataColumn("Contadores_Pedidos_Programados", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnContadores_Pedidos_Programados)
             Me.columnSerie_Para_Fra_Rectificativas = New Global.System.Data.DataColumn("Serie_Para_Fra_Rectificativas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSerie_Para_Fra_Rectificativas)
@@ -798,9 +798,9 @@ Partial Public Class DsSeries
             MyBase.Columns.Add(Me.columnDisenyo_Albaranes_Compra)
             Me.columnSeleccionar_Disenyo_AlImprimir = New Global.System.Data.DataColumn("Seleccionar_Disenyo_AlImprimir", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSeleccionar_Disenyo_AlImprimir)
-            Me.columnAlmacen_Venta = New Global.System.Data.DataColumn("Almacen_Venta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAlmacen_Venta = New Global.System.Data.DataColumn("Almacen_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAlmacen_Venta)
-            Me.columnAlmacen_Compra = New Global.System.Data.DataColumn("Almacen_Compra", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnAlmacen_Compra = New Global.System.Data.DataColumn("Almacen_Compra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAlmacen_Compra)
             Me.columnAvisar_Cambio_Precio_Compra = New Global.System.Data.DataColumn("Avisar_Cambio_Precio_Compra", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAvisar_Cambio_Precio_Compra)
@@ -818,7 +818,7 @@ Partial Public Class DsSeries
             MyBase.Columns.Add(Me.columnDisenyo_RecibosSEPA)
             Me.columnComentario_Repeticion_FacturasVenta = New Global.System.Data.DataColumn("Comentario_Repeticion_FacturasVenta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnComentario_Repeticion_FacturasVenta)
-            Me.columnCodSignaturaDigital = New Global.System.Data.DataColumn("CodSignaturaDigital", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodSignaturaDigital = New Global.System.Data.DataColumn("CodSignaturaDigital", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodSignaturaDigital)
             Me.columnSerie_Bloqueada_Para_Pedidos_Compras = New Global.System.Data.DataColumn("Serie_Bloqueada_Para_Pedidos_Compras", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSerie_Bloqueada_Para_Pedidos_Compras)
@@ -830,7 +830,7 @@ Partial Public Class DsSeries
             MyBase.Columns.Add(Me.columnSerie_Inactiva)
             Me.columnVendedorNIF = New Global.System.Data.DataColumn("VendedorNIF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVendedorNIF)
-            Me.columnVencimientos_PorFechaFra_FechaOperacion = New Global.System.Data.DataColumn("Vencimientos_PorFechaFra_FechaOperacion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnVencimientos_PorFechaFra_FechaOperacion = New Global.System.Data.DataColumn("Vencimientos_PorFechaFra_FechaOperacion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnVencimientos_PorFechaFra_FechaOperacion)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie}, true))
             Me.columnSerie.AllowDBNull = false
@@ -909,10 +909,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Contador_Pedidos_Compra() As String
+        Public Property Contador_Pedidos_Compra() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Contador_Pedidos_CompraColumn),String)
+                    Return CType(Me(Me.tableSeries.Contador_Pedidos_CompraColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contador_Pedidos_Compra' in table 'Series' is DBNull.", e)
                 End Try
@@ -922,10 +922,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Contador_Albaranes_Compras() As String
+        Public Property Contador_Albaranes_Compras() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Contador_Albaranes_ComprasColumn),String)
+                    Return CType(Me(Me.tableSeries.Contador_Albaranes_ComprasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contador_Albaranes_Compras' in table 'Series' is DBNull.", e)
                 End Try
@@ -935,10 +935,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Contador_Facturas_Compra() As String
+        Public Property Contador_Facturas_Compra() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Contador_Facturas_CompraColumn),String)
+                    Return CType(Me(Me.tableSeries.Contador_Facturas_CompraColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contador_Facturas_Compra' in table 'Series' is DBNull.", e)
                 End Try
@@ -948,10 +948,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Contadores_Presupuestos_Venta() As String
+        Public Property Contadores_Presupuestos_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Contadores_Presupuestos_VentaColumn),String)
+                    Return CType(Me(Me.tableSeries.Contadores_Presupuestos_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Presupuestos_Venta' in table 'Series' is DBNull.", e)
                 End Try
@@ -961,10 +961,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Contadores_Pedidos_Venta() As String
+        Public Property Contadores_Pedidos_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Contadores_Pedidos_VentaColumn),String)
+                    Return CType(Me(Me.tableSeries.Contadores_Pedidos_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Pedidos_Venta' in table 'Series' is DBNull.", e)
                 End Try
@@ -974,10 +974,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Contadores_Albaranes_Venta() As String
+        Public Property Contadores_Albaranes_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Contadores_Albaranes_VentaColumn),String)
+                    Return CType(Me(Me.tableSeries.Contadores_Albaranes_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Albaranes_Venta' in table 'Series' is DBNull.", e)
                 End Try
@@ -987,10 +987,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Contadores_Facturas_Venta() As String
+        Public Property Contadores_Facturas_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Contadores_Facturas_VentaColumn),String)
+                    Return CType(Me(Me.tableSeries.Contadores_Facturas_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Facturas_Venta' in table 'Series' is DBNull.", e)
                 End Try
@@ -1013,10 +1013,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Iva_Articulo_o_Iva_Cliente_Ventas() As String
+        Public Property Iva_Articulo_o_Iva_Cliente_Ventas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Iva_Articulo_o_Iva_Cliente_VentasColumn),String)
+                    Return CType(Me(Me.tableSeries.Iva_Articulo_o_Iva_Cliente_VentasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Iva_Articulo_o_Iva_Cliente_Ventas' in table 'Series' is DBNull.", e)
                 End Try
@@ -1026,10 +1026,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Num_Copias_Facturas_Ventas() As String
+        Public Property Num_Copias_Facturas_Ventas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Num_Copias_Facturas_VentasColumn),String)
+                    Return CType(Me(Me.tableSeries.Num_Copias_Facturas_VentasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Num_Copias_Facturas_Ventas' in table 'Series' is DBNull.", e)
                 End Try
@@ -1377,10 +1377,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Contadores_Pedidos_Programados() As String
+        Public Property Contadores_Pedidos_Programados() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Contadores_Pedidos_ProgramadosColumn),String)
+                    Return CType(Me(Me.tableSeries.Contadores_Pedidos_ProgramadosColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Contadores_Pedidos_Programados' in table 'Series' is DBNull.", e)
                 End Try
@@ -1442,10 +1442,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Almacen_Venta() As String
+        Public Property Almacen_Venta() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Almacen_VentaColumn),String)
+                    Return CType(Me(Me.tableSeries.Almacen_VentaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen_Venta' in table 'Series' is DBNull.", e)
                 End Try
@@ -1455,10 +1455,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Almacen_Compra() As String
+        Public Property Almacen_Compra() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Almacen_CompraColumn),String)
+                    Return CType(Me(Me.tableSeries.Almacen_CompraColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen_Compra' in table 'Series' is DBNull.", e)
                 End Try
@@ -1572,10 +1572,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property CodSignaturaDigital() As String
+        Public Property CodSignaturaDigital() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.CodSignaturaDigitalColumn),String)
+                    Return CType(Me(Me.tableSeries.CodSignaturaDigitalColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'CodSignaturaDigital' in table 'Series' is DBNull.", e)
                 End Try
@@ -1650,10 +1650,10 @@ Partial Public Class DsSeries
             End Set
         End Property
 
-        Public Property Vencimientos_PorFechaFra_FechaOperacion() As String
+        Public Property Vencimientos_PorFechaFra_FechaOperacion() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableSeries.Vencimientos_PorFechaFra_FechaOperacionColumn),String)
+                    Return CType(Me(Me.tableSeries.Vencimientos_PorFechaFra_FechaOperacionColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Vencimientos_PorFechaFra_FechaOperacion' in table 'Series' is DBNull.", e)
                 End Try

@@ -221,7 +221,7 @@ Partial Public Class DsTarjetasPrepago
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddTarjetasPrepagoRow(ByVal Tipo As Decimal, ByVal Numero As Decimal, ByVal Estado As Integer, ByVal Total_Cargas As String, ByVal Total_Ventas As Boolean, ByVal Saldo As Decimal, ByVal Fecha_CaducidadTarjetaAnonima As Date) As TarjetasPrepagoRow
+        Public Overloads Function AddTarjetasPrepagoRow(ByVal Tipo As Decimal, ByVal Numero As Decimal, ByVal Estado As Decimal, ByVal Total_Cargas As Decimal, ByVal Total_Ventas As Decimal, ByVal Saldo As Decimal, ByVal Fecha_CaducidadTarjetaAnonima As Date) As TarjetasPrepagoRow
             Dim rowTarjetasPrepagoRow As TarjetasPrepagoRow = CType(Me.NewRow,TarjetasPrepagoRow)
             Dim columnValuesArray() As Object = New Object() {Tipo, Numero, Estado, Total_Cargas, Total_Ventas, Saldo, Fecha_CaducidadTarjetaAnonima}
             rowTarjetasPrepagoRow.ItemArray = columnValuesArray
@@ -258,11 +258,11 @@ Partial Public Class DsTarjetasPrepago
             MyBase.Columns.Add(Me.columnTipo)
             Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumero)
-            Me.columnEstado = New Global.System.Data.DataColumn("Estado", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnEstado = New Global.System.Data.DataColumn("Estado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnEstado)
-            Me.columnTotal_Cargas = New Global.System.Data.DataColumn("Total_Cargas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Cargas = New Global.System.Data.DataColumn("Total_Cargas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Cargas)
-            Me.columnTotal_Ventas = New Global.System.Data.DataColumn("Total_Ventas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTotal_Ventas = New Global.System.Data.DataColumn("Total_Ventas", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Ventas)
             Me.columnSaldo = New Global.System.Data.DataColumn("Saldo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSaldo)
@@ -346,10 +346,10 @@ Partial Public Class DsTarjetasPrepago
             End Set
         End Property
 
-        Public Property Estado() As Integer
+        Public Property Estado() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTarjetasPrepago.EstadoColumn),Integer)
+                    Return CType(Me(Me.tableTarjetasPrepago.EstadoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Estado' in table 'TarjetasPrepago' is DBNull.", e)
                 End Try
@@ -359,10 +359,10 @@ Partial Public Class DsTarjetasPrepago
             End Set
         End Property
 
-        Public Property Total_Cargas() As String
+        Public Property Total_Cargas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTarjetasPrepago.Total_CargasColumn),String)
+                    Return CType(Me(Me.tableTarjetasPrepago.Total_CargasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Cargas' in table 'TarjetasPrepago' is DBNull.", e)
                 End Try
@@ -372,10 +372,10 @@ Partial Public Class DsTarjetasPrepago
             End Set
         End Property
 
-        Public Property Total_Ventas() As Boolean
+        Public Property Total_Ventas() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTarjetasPrepago.Total_VentasColumn),Boolean)
+                    Return CType(Me(Me.tableTarjetasPrepago.Total_VentasColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Ventas' in table 'TarjetasPrepago' is DBNull.", e)
                 End Try
@@ -602,7 +602,7 @@ Partial Public Class DsTarjetasPrepago
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddTarjetasPrepago_MovimientosRow(ByVal Tipo As Decimal, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Codigo_Movimiento As String, ByVal Descripcion As String, ByVal Tipo_Documento As Decimal, ByVal Numero_Documento As String, ByVal Terminal_Documento As Decimal, ByVal Fecha_Documento As Date, ByVal Importe_Entrada As String, ByVal Importe_Salida As String, ByVal Serie_Documento As String) As TarjetasPrepago_MovimientosRow
+        Public Overloads Function AddTarjetasPrepago_MovimientosRow(ByVal Tipo As Decimal, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Codigo_Movimiento As Decimal, ByVal Descripcion As String, ByVal Tipo_Documento As Decimal, ByVal Numero_Documento As Decimal, ByVal Terminal_Documento As Decimal, ByVal Fecha_Documento As Date, ByVal Importe_Entrada As Decimal, ByVal Importe_Salida As Decimal, ByVal Serie_Documento As String) As TarjetasPrepago_MovimientosRow
             Dim rowTarjetasPrepago_MovimientosRow As TarjetasPrepago_MovimientosRow = CType(Me.NewRow,TarjetasPrepago_MovimientosRow)
             Dim columnValuesArray() As Object = New Object() {Tipo, Numero, Linea, Fecha, Terminal, Codigo_Movimiento, Descripcion, Tipo_Documento, Numero_Documento, Terminal_Documento, Fecha_Documento, Importe_Entrada, Importe_Salida, Serie_Documento}
             rowTarjetasPrepago_MovimientosRow.ItemArray = columnValuesArray
@@ -652,21 +652,21 @@ Partial Public Class DsTarjetasPrepago
             MyBase.Columns.Add(Me.columnFecha)
             Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerminal)
-            Me.columnCodigo_Movimiento = New Global.System.Data.DataColumn("Codigo_Movimiento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnCodigo_Movimiento = New Global.System.Data.DataColumn("Codigo_Movimiento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo_Movimiento)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
             Me.columnTipo_Documento = New Global.System.Data.DataColumn("Tipo_Documento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Documento)
-            Me.columnNumero_Documento = New Global.System.Data.DataColumn("Numero_Documento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnNumero_Documento = New Global.System.Data.DataColumn("Numero_Documento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumero_Documento)
             Me.columnTerminal_Documento = New Global.System.Data.DataColumn("Terminal_Documento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerminal_Documento)
             Me.columnFecha_Documento = New Global.System.Data.DataColumn("Fecha_Documento", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFecha_Documento)
-            Me.columnImporte_Entrada = New Global.System.Data.DataColumn("Importe_Entrada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImporte_Entrada = New Global.System.Data.DataColumn("Importe_Entrada", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImporte_Entrada)
-            Me.columnImporte_Salida = New Global.System.Data.DataColumn("Importe_Salida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnImporte_Salida = New Global.System.Data.DataColumn("Importe_Salida", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnImporte_Salida)
             Me.columnSerie_Documento = New Global.System.Data.DataColumn("Serie_Documento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSerie_Documento)
@@ -788,10 +788,10 @@ Partial Public Class DsTarjetasPrepago
             End Set
         End Property
 
-        Public Property Codigo_Movimiento() As String
+        Public Property Codigo_Movimiento() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTarjetasPrepago_Movimientos.Codigo_MovimientoColumn),String)
+                    Return CType(Me(Me.tableTarjetasPrepago_Movimientos.Codigo_MovimientoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Movimiento' in table 'TarjetasPrepago_Movimientos' is DBNull.", e)
                 End Try
@@ -827,10 +827,10 @@ Partial Public Class DsTarjetasPrepago
             End Set
         End Property
 
-        Public Property Numero_Documento() As String
+        Public Property Numero_Documento() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTarjetasPrepago_Movimientos.Numero_DocumentoColumn),String)
+                    Return CType(Me(Me.tableTarjetasPrepago_Movimientos.Numero_DocumentoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Numero_Documento' in table 'TarjetasPrepago_Movimientos' is DBNull.", e)
                 End Try
@@ -866,10 +866,10 @@ Partial Public Class DsTarjetasPrepago
             End Set
         End Property
 
-        Public Property Importe_Entrada() As String
+        Public Property Importe_Entrada() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTarjetasPrepago_Movimientos.Importe_EntradaColumn),String)
+                    Return CType(Me(Me.tableTarjetasPrepago_Movimientos.Importe_EntradaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Importe_Entrada' in table 'TarjetasPrepago_Movimientos' is DBNull.", e)
                 End Try
@@ -879,10 +879,10 @@ Partial Public Class DsTarjetasPrepago
             End Set
         End Property
 
-        Public Property Importe_Salida() As String
+        Public Property Importe_Salida() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTarjetasPrepago_Movimientos.Importe_SalidaColumn),String)
+                    Return CType(Me(Me.tableTarjetasPrepago_Movimientos.Importe_SalidaColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Importe_Salida' in table 'TarjetasPrepago_Movimientos' is DBNull.", e)
                 End Try

@@ -5569,7 +5569,7 @@ Partial Public Class DsTerminales
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddTerminales_HoraFelizRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Descripcion As String, ByVal Tramo1_Hora1 As Date, ByVal Tramo1_Hora2 As Date, ByVal Tipo_Precio1 As String, ByVal Tramo2_Hora1 As Date, ByVal Tramo2_Hora2 As Date, ByVal Tipo_Precio2 As String, ByVal Tramo3_Hora1 As Date, ByVal Tramo3_Hora2 As Date, ByVal Tipo_Precio3 As String, ByVal Tramo4_Hora1 As Date, ByVal Tramo4_Hora2 As Date, ByVal Tipo_Precio4 As String) As Terminales_HoraFelizRow
+        Public Overloads Function AddTerminales_HoraFelizRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Descripcion As String, ByVal Tramo1_Hora1 As Date, ByVal Tramo1_Hora2 As Date, ByVal Tipo_Precio1 As Decimal, ByVal Tramo2_Hora1 As Date, ByVal Tramo2_Hora2 As Date, ByVal Tipo_Precio2 As Decimal, ByVal Tramo3_Hora1 As Date, ByVal Tramo3_Hora2 As Date, ByVal Tipo_Precio3 As Decimal, ByVal Tramo4_Hora1 As Date, ByVal Tramo4_Hora2 As Date, ByVal Tipo_Precio4 As Decimal) As Terminales_HoraFelizRow
             Dim rowTerminales_HoraFelizRow As Terminales_HoraFelizRow = CType(Me.NewRow,Terminales_HoraFelizRow)
             Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Descripcion, Tramo1_Hora1, Tramo1_Hora2, Tipo_Precio1, Tramo2_Hora1, Tramo2_Hora2, Tipo_Precio2, Tramo3_Hora1, Tramo3_Hora2, Tipo_Precio3, Tramo4_Hora1, Tramo4_Hora2, Tipo_Precio4}
             rowTerminales_HoraFelizRow.ItemArray = columnValuesArray
@@ -5620,25 +5620,25 @@ Partial Public Class DsTerminales
             MyBase.Columns.Add(Me.columnTramo1_Hora1)
             Me.columnTramo1_Hora2 = New Global.System.Data.DataColumn("Tramo1_Hora2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTramo1_Hora2)
-            Me.columnTipo_Precio1 = New Global.System.Data.DataColumn("Tipo_Precio1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipo_Precio1 = New Global.System.Data.DataColumn("Tipo_Precio1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Precio1)
             Me.columnTramo2_Hora1 = New Global.System.Data.DataColumn("Tramo2_Hora1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTramo2_Hora1)
             Me.columnTramo2_Hora2 = New Global.System.Data.DataColumn("Tramo2_Hora2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTramo2_Hora2)
-            Me.columnTipo_Precio2 = New Global.System.Data.DataColumn("Tipo_Precio2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipo_Precio2 = New Global.System.Data.DataColumn("Tipo_Precio2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Precio2)
             Me.columnTramo3_Hora1 = New Global.System.Data.DataColumn("Tramo3_Hora1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTramo3_Hora1)
             Me.columnTramo3_Hora2 = New Global.System.Data.DataColumn("Tramo3_Hora2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTramo3_Hora2)
-            Me.columnTipo_Precio3 = New Global.System.Data.DataColumn("Tipo_Precio3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipo_Precio3 = New Global.System.Data.DataColumn("Tipo_Precio3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Precio3)
             Me.columnTramo4_Hora1 = New Global.System.Data.DataColumn("Tramo4_Hora1", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTramo4_Hora1)
             Me.columnTramo4_Hora2 = New Global.System.Data.DataColumn("Tramo4_Hora2", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTramo4_Hora2)
-            Me.columnTipo_Precio4 = New Global.System.Data.DataColumn("Tipo_Precio4", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnTipo_Precio4 = New Global.System.Data.DataColumn("Tipo_Precio4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Precio4)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
             Me.columnCodigo.AllowDBNull = false
@@ -5731,10 +5731,10 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
-        Public Property Tipo_Precio1() As String
+        Public Property Tipo_Precio1() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tipo_Precio1Column),String)
+                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tipo_Precio1Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio1' in table 'Terminales_HoraFeliz' is DBNull.", e)
                 End Try
@@ -5744,10 +5744,10 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
-        Public Property Tipo_Precio2() As String
+        Public Property Tipo_Precio2() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tipo_Precio2Column),String)
+                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tipo_Precio2Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio2' in table 'Terminales_HoraFeliz' is DBNull.", e)
                 End Try
@@ -5757,10 +5757,10 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
-        Public Property Tipo_Precio3() As String
+        Public Property Tipo_Precio3() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tipo_Precio3Column),String)
+                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tipo_Precio3Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio3' in table 'Terminales_HoraFeliz' is DBNull.", e)
                 End Try
@@ -5770,10 +5770,10 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
-        Public Property Tipo_Precio4() As String
+        Public Property Tipo_Precio4() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tipo_Precio4Column),String)
+                    Return CType(Me(Me.tableTerminales_HoraFeliz.Tipo_Precio4Column),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio4' in table 'Terminales_HoraFeliz' is DBNull.", e)
                 End Try
