@@ -121,11 +121,11 @@ GO
 
 CREATE TABLE [dbo].[AlbaranesC_Sublineas] (
     [Serie_Albaran] varchar(255) NOT NULL,
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Sublinea] nvarchar(255) NOT NULL,
-    [Almacen] nvarchar(255) NULL,
-    [Cod_Articulo] nvarchar(255) NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Sublinea] decimal(5, 0) NOT NULL,
+    [Almacen] decimal(6, 0) NULL,
+    [Cod_Articulo] decimal(13, 0) NULL,
     [N_Serie] varchar(255) NULL,
     CONSTRAINT [PK_AlbaranesC_Sublineas] PRIMARY KEY ([Codigo], [Linea], [Serie_Albaran], [Sublinea])
 )
@@ -410,13 +410,13 @@ CREATE TABLE [dbo].[Anulaciones_Auxiliares] (
 GO
 
 CREATE TABLE [dbo].[AperturasCajon] (
-    [Terminal] nvarchar(255) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
     [Fecha] datetime NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Turno] nvarchar(255) NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Turno] decimal(1, 0) NULL,
     [Hora] datetime NULL,
-    [Empleado] nvarchar(255) NULL,
-    [Origen] nvarchar(255) NULL,
+    [Empleado] decimal(6, 0) NULL,
+    [Origen] decimal(2, 0) NULL,
     CONSTRAINT [PK_AperturasCajon] PRIMARY KEY ([Fecha], [Linea], [Terminal])
 )
 GO
@@ -772,7 +772,7 @@ CREATE TABLE [dbo].[Articulos] (
 GO
 
 CREATE TABLE [dbo].[Articulos_CartaElectronica_Cabecera] (
-    [Articulo] nvarchar(255) NOT NULL,
+    [Articulo] decimal(13, 0) NOT NULL,
     [Ruta_Grafico] varchar(255) NULL,
     [Descripcion_Ampliada_Idioma1] varchar(255) NULL,
     [Descripcion_Ampliada_Idioma2] varchar(255) NULL,
@@ -808,15 +808,15 @@ CREATE TABLE [dbo].[Articulos_Coeficientes] (
 GO
 
 CREATE TABLE [dbo].[Articulos_Escandallos] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Articulo] nvarchar(255) NULL,
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
-    [PMC] nvarchar(255) NULL,
-    [UPC] nvarchar(255) NULL,
-    [Total_A_PMC] nvarchar(255) NULL,
-    [Total_A_UPC] nvarchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [PMC] decimal(14, 5) NULL,
+    [UPC] decimal(14, 5) NULL,
+    [Total_A_PMC] decimal(14, 5) NULL,
+    [Total_A_UPC] decimal(14, 5) NULL,
     CONSTRAINT [PK_Articulos_Escandallos] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
@@ -838,9 +838,9 @@ CREATE TABLE [dbo].[Articulos_Idiomas_Cabecera] (
 GO
 
 CREATE TABLE [dbo].[Articulos_Idiomas_Lineas] (
-    [Articulo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Codigo_Idioma] nvarchar(255) NULL,
+    [Articulo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Idioma] decimal(3, 0) NULL,
     [Descripcion_General] varchar(255) NULL,
     [Descripcion_Proporcion_1] varchar(255) NULL,
     [Descripcion_Proporcion_2] varchar(255) NULL,
@@ -1127,21 +1127,21 @@ CREATE TABLE [dbo].[Articulos_TarifasFactur] (
 GO
 
 CREATE TABLE [dbo].[Articulos_TyC] (
-    [Articulo] nvarchar(255) NOT NULL,
-    [D1] nvarchar(255) NOT NULL,
-    [D2] nvarchar(255) NOT NULL,
-    [D3] nvarchar(255) NOT NULL,
-    [PVP1] nvarchar(255) NULL,
-    [PVP2] nvarchar(255) NULL,
-    [PVP3] nvarchar(255) NULL,
-    [PVP4] nvarchar(255) NULL,
-    [PVP5] nvarchar(255) NULL,
-    [PReb1] nvarchar(255) NULL,
-    [DtoReb1] nvarchar(255) NULL,
-    [PReb2] nvarchar(255) NULL,
-    [DtoReb2] nvarchar(255) NULL,
-    [PReb3] nvarchar(255) NULL,
-    [DtoReb3] nvarchar(255) NULL,
+    [Articulo] decimal(13, 0) NOT NULL,
+    [D1] decimal(5, 0) NOT NULL,
+    [D2] decimal(5, 0) NOT NULL,
+    [D3] decimal(5, 0) NOT NULL,
+    [PVP1] decimal(14, 5) NULL,
+    [PVP2] decimal(14, 5) NULL,
+    [PVP3] decimal(14, 5) NULL,
+    [PVP4] decimal(14, 5) NULL,
+    [PVP5] decimal(14, 5) NULL,
+    [PReb1] decimal(14, 5) NULL,
+    [DtoReb1] decimal(5, 2) NULL,
+    [PReb2] decimal(14, 5) NULL,
+    [DtoReb2] decimal(5, 2) NULL,
+    [PReb3] decimal(14, 5) NULL,
+    [DtoReb3] decimal(5, 2) NULL,
     [CodigoAlternativo] varchar(255) NULL,
     [CodigoAlternativoBDP] int NULL,
     CONSTRAINT [PK_Articulos_TyC] PRIMARY KEY ([Articulo], [D1], [D2], [D3])
@@ -1211,18 +1211,18 @@ CREATE TABLE [dbo].[BalanzasAutoventa] (
 GO
 
 CREATE TABLE [dbo].[BalanzasAutoventa_Lineas] (
-    [Terminal] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Posicion] nvarchar(255) NULL,
-    [Numero_Identificador] nvarchar(255) NULL,
-    [Codigo_Articulo] nvarchar(255) NULL,
+    [Terminal] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Posicion] decimal(5, 0) NULL,
+    [Numero_Identificador] decimal(5, 0) NULL,
+    [Codigo_Articulo] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
     CONSTRAINT [PK_BalanzasAutoventa_Lineas] PRIMARY KEY ([Linea], [Terminal])
 )
 GO
 
 CREATE TABLE [dbo].[BotoneraTPV] (
-    [CodigoTerminal] nvarchar(255) NOT NULL,
+    [CodigoTerminal] decimal(5, 0) NOT NULL,
     [Tipo] int NOT NULL,
     [Pagina] int NOT NULL,
     [Fila] int NOT NULL,
@@ -1234,7 +1234,7 @@ CREATE TABLE [dbo].[BotoneraTPV] (
     [Texto1] varchar(255) NULL,
     [Texto2] varchar(255) NULL,
     [FuncionInterna] varchar(255) NULL,
-    [CodTeclaProgramada] nvarchar(255) NULL,
+    [CodTeclaProgramada] decimal(3, 0) NULL,
     CONSTRAINT [PK_BotoneraTPV] PRIMARY KEY ([CodigoTerminal], [Columna], [Fila], [Pagina], [Tipo])
 )
 GO
@@ -1251,8 +1251,8 @@ CREATE TABLE [dbo].[BotoneraTPV_Cabecera] (
 GO
 
 CREATE TABLE [dbo].[BotoneraTPV_TeclasProgramadas_Lineas] (
-    [CodigoTeclaProgramada] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
+    [CodigoTeclaProgramada] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
     [Funcion] int NULL,
     [FuncionEsp] int NULL,
     [CadenaEntrada] varchar(255) NULL,
@@ -1369,20 +1369,20 @@ CREATE TABLE [dbo].[Caja_DesgloseMoneda] (
 GO
 
 CREATE TABLE [dbo].[Caja_Lineas] (
-    [Terminal] nvarchar(255) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
     [Fecha] datetime NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Turno] nvarchar(255) NULL,
-    [FormaPago] nvarchar(255) NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Turno] decimal(1, 0) NULL,
+    [FormaPago] decimal(2, 0) NULL,
     [Desc_FormaPago] varchar(255) NULL,
-    [Num_Concepto] nvarchar(255) NULL,
+    [Num_Concepto] decimal(3, 0) NULL,
     [Concepto] varchar(255) NULL,
-    [Entrada_Salida] nvarchar(255) NULL,
-    [Importe_Entrada] nvarchar(255) NULL,
-    [Importe_Salida] nvarchar(255) NULL,
+    [Entrada_Salida] decimal(1, 0) NULL,
+    [Importe_Entrada] decimal(14, 5) NULL,
+    [Importe_Salida] decimal(14, 5) NULL,
     [Desglose] bit NULL,
-    [Num_Impresiones] nvarchar(255) NULL,
-    [Empleado] nvarchar(255) NULL,
+    [Num_Impresiones] decimal(2, 0) NULL,
+    [Empleado] decimal(6, 0) NULL,
     [CRC] int NULL,
     CONSTRAINT [PK_Caja_Lineas] PRIMARY KEY ([Fecha], [Linea], [Terminal])
 )
@@ -1429,18 +1429,18 @@ CREATE TABLE [dbo].[Calles] (
 GO
 
 CREATE TABLE [dbo].[Camareros_ExtrasControlPresencia] (
-    [Camarero] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
+    [Camarero] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
     [Fecha] datetime NULL,
-    [Horas] nvarchar(255) NULL,
-    [CampoNumerico] nvarchar(255) NULL,
+    [Horas] decimal(4, 2) NULL,
+    [CampoNumerico] decimal(18, 0) NULL,
     [CampoString] varchar(255) NULL,
     CONSTRAINT [PK_Camareros_ExtrasControlPresencia] PRIMARY KEY ([Camarero], [Linea])
 )
 GO
 
 CREATE TABLE [dbo].[CartaElectronica_Alergias] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(5, 0) NOT NULL,
     [Descripcion_Idioma1] varchar(255) NULL,
     [Descripcion_Idioma2] varchar(255) NULL,
     [Descripcion_Idioma3] varchar(255) NULL,
@@ -1456,7 +1456,7 @@ CREATE TABLE [dbo].[CFCoreChaining] (
     [PreviousDocSeriesNumber] nvarchar(255) NULL,
     [PreviousDocSeries] nvarchar(255) NULL,
     [PreviousDocNumber] int NULL,
-    [PreviousDocIssueDate] nvarchar(255) NULL,
+    [PreviousDocIssueDate] date NULL,
     [PreviousDocHash] nvarchar(255) NULL,
     [ID] int IDENTITY(1,1) NOT NULL,
     CONSTRAINT [PK_CFCoreChaining] PRIMARY KEY ([ID])
@@ -1504,7 +1504,7 @@ CREATE TABLE [dbo].[CFCoreTaxRegistry] (
     [DocumentIdentifierSub1] nvarchar(255) NULL,
     [DocumentIdentifierSub2] nvarchar(255) NULL,
     [CloudStatus] int NULL,
-    [CloudPresentationDate] int NULL,
+    [CloudPresentationDate] datetime2 NULL,
     [CloudTrackingCode] nvarchar(255) NULL,
     [CloudErrorCode] nvarchar(255) NULL,
     [CloudErrorMessage] nvarchar(255) NULL,
@@ -1512,7 +1512,7 @@ CREATE TABLE [dbo].[CFCoreTaxRegistry] (
     [PreviousDocSeriesNumber] nvarchar(255) NULL,
     [PreviousDocSeries] nvarchar(255) NULL,
     [PreviousDocNumber] int NULL,
-    [PreviousDocIssueDate] int NULL,
+    [PreviousDocIssueDate] date NULL,
     [PreviousDocHash] nvarchar(255) NULL,
     [Corrections] nvarchar(255) NULL,
     [Extension] varbinary(max) NULL,
@@ -1542,13 +1542,13 @@ CREATE TABLE [dbo].[ChequesRegalo] (
 GO
 
 CREATE TABLE [dbo].[Cliente_Empleados] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Empleado] nvarchar(255) NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Empleado] decimal(5, 0) NULL,
     [Nombre] nvarchar(255) NULL,
-    [Limite_Credito_Diario] nvarchar(255) NULL,
+    [Limite_Credito_Diario] decimal(14, 5) NULL,
     [Fecha] datetime NULL,
-    [Importe] nvarchar(255) NULL,
+    [Importe] decimal(14, 5) NULL,
     CONSTRAINT [PK_Cliente_Empleados] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
@@ -1575,8 +1575,8 @@ CREATE TABLE [dbo].[Clientes_Delegaciones] (
 GO
 
 CREATE TABLE [dbo].[Clientes_PersonasContacto] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
     [Nombre] varchar(255) NULL,
     [Cargo] varchar(255) NULL,
     [Telefono1] varchar(255) NULL,
@@ -1587,16 +1587,16 @@ CREATE TABLE [dbo].[Clientes_PersonasContacto] (
 GO
 
 CREATE TABLE [dbo].[Clientes_PreciosPactadosArticulos] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Articulo] nvarchar(255) NULL,
-    [Precio_Sin_Iva] nvarchar(255) NULL,
-    [Precio_Con_Iva] nvarchar(255) NULL,
-    [Dto1] nvarchar(255) NULL,
-    [Dto2] nvarchar(255) NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NULL,
+    [Precio_Sin_Iva] decimal(14, 5) NULL,
+    [Precio_Con_Iva] decimal(14, 5) NULL,
+    [Dto1] decimal(5, 2) NULL,
+    [Dto2] decimal(5, 2) NULL,
     [Fecha_Inicial] datetime NULL,
     [Fecha_Final] datetime NULL,
-    [Porcen_Comision] nvarchar(255) NULL,
+    [Porcen_Comision] decimal(5, 2) NULL,
     CONSTRAINT [PK_Clientes_PreciosPactadosArticulos] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
@@ -1651,79 +1651,79 @@ CREATE TABLE [dbo].[Clientes_SDO] (
 GO
 
 CREATE TABLE [dbo].[ColoresTpv] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(3, 0) NOT NULL,
     [Descripcion] nvarchar(255) NULL,
-    [Bordes3D] nvarchar(255) NULL,
-    [Color_Fondo_Formulario] nvarchar(255) NULL,
-    [Color_Fondo_ContenedorDepart] nvarchar(255) NULL,
-    [Color_Fondo_ContenedorPLUs] nvarchar(255) NULL,
-    [Color_Fondo_Maxipantalla] nvarchar(255) NULL,
-    [Color_Fondo_Botonera] nvarchar(255) NULL,
-    [Color_Calculadora_Fondo] nvarchar(255) NULL,
-    [Color_Calculadora_PantallaFondo] nvarchar(255) NULL,
-    [Color_Calculadora_PantallaTexto] nvarchar(255) NULL,
-    [Color_Subtotal_Fondo] nvarchar(255) NULL,
-    [Color_Subtotal_Texto] nvarchar(255) NULL,
-    [Color_Opciones_Fondo] nvarchar(255) NULL,
-    [Color_Opciones_Texto] nvarchar(255) NULL,
-    [Color_LabelsInfo_Panel] nvarchar(255) NULL,
-    [Color_LabelsInfo_Fondo] nvarchar(255) NULL,
-    [Color_LabelsInfo_Texto] nvarchar(255) NULL,
-    [Color_Comanda_Panel] nvarchar(255) NULL,
-    [Color_ComandaInfo_Fondo] nvarchar(255) NULL,
-    [Color_ComandaInfo_Texto] nvarchar(255) NULL,
-    [Color_ComandaSubopcion_Fondo] nvarchar(255) NULL,
-    [Color_ComandaSubopcion_Texto] nvarchar(255) NULL,
-    [Tamanyo_Letra_Comanda] nvarchar(255) NULL,
-    [Color_GridComanda_TextoRow] nvarchar(255) NULL,
-    [Color_GridComanda_FondoRow] nvarchar(255) NULL,
-    [Color_GridComanda_FondoRowAlternate] nvarchar(255) NULL,
-    [Color_GridComanda_FondoRowSelected] nvarchar(255) NULL,
-    [Color_GridComanda_TextoRowSelected] nvarchar(255) NULL,
-    [Color_GridComanda_TextoNivel] nvarchar(255) NULL,
-    [Color_GridComanda_FondoNivel] nvarchar(255) NULL,
-    [Color_GridComanda_TextoHeader] nvarchar(255) NULL,
-    [Color_GridComanda_FondoHeader1] nvarchar(255) NULL,
-    [Color_GridComanda_FondoHeader2] nvarchar(255) NULL,
-    [Color_Comentarios_Panel] nvarchar(255) NULL,
-    [Color_Comentarios_Titulo_Fondo] nvarchar(255) NULL,
-    [Color_Comentarios_Titulo_Texto] nvarchar(255) NULL,
-    [Color_Comentarios_ContenedorGrupos] nvarchar(255) NULL,
-    [Color_Comentarios_ContenedorComent] nvarchar(255) NULL,
-    [Color_GridComent_TextoRow] nvarchar(255) NULL,
-    [Color_GridComent_FondoRow] nvarchar(255) NULL,
-    [Color_GridComent_FondoRowAlternate] nvarchar(255) NULL,
-    [Color_GridComent_FondoRowSelected] nvarchar(255) NULL,
-    [Color_GridComent_TextoRowSelected] nvarchar(255) NULL,
-    [Color_GridComent_TextoHeader] nvarchar(255) NULL,
-    [Color_GridComent_FondoHeader1] nvarchar(255) NULL,
-    [Color_GridComent_FondoHeader2] nvarchar(255) NULL,
-    [Color_Suplementos_Panel] nvarchar(255) NULL,
-    [Color_Suplementos_Titulo_Fondo] nvarchar(255) NULL,
-    [Color_Suplementos_Titulo_Texto] nvarchar(255) NULL,
-    [Color_Suplementos_Subtotal_Fondo] nvarchar(255) NULL,
-    [Color_Suplementos_Subtotal_Texto] nvarchar(255) NULL,
-    [Color_Suplementos_ContenedorGrupos] nvarchar(255) NULL,
-    [Color_Suplementos_ContenedorSuplem] nvarchar(255) NULL,
-    [Color_GridSuple_TextoRow] nvarchar(255) NULL,
-    [Color_GridSuple_FondoRow] nvarchar(255) NULL,
-    [Color_GridSuple_FondoRowAlternate] nvarchar(255) NULL,
-    [Color_GridSuple_FondoRowSelected] nvarchar(255) NULL,
-    [Color_GridSuple_TextoRowSelected] nvarchar(255) NULL,
-    [Color_GridSuple_TextoHeader] nvarchar(255) NULL,
-    [Color_GridSuple_FondoHeader1] nvarchar(255) NULL,
-    [Color_GridSuple_FondoHeader2] nvarchar(255) NULL,
-    [ComandaApariencia_TipoLayout] nvarchar(255) NULL,
-    [ComandaApariencia_MostrarCabecera] nvarchar(255) NULL,
-    [ComandaApariencia_TamanyoFuenteDescripcion] nvarchar(255) NULL,
-    [ComandaApariencia_TamanyoFuente] nvarchar(255) NULL,
-    [ComandaLayoutSerializado] nvarchar(255) NULL,
-    [Color_BordeTecla_ArticulosDepartamentos] nvarchar(255) NULL,
-    [Color_BordeTecla_Comentarios] nvarchar(255) NULL,
-    [Color_BordeTecla_Suplementos] nvarchar(255) NULL,
-    [PorcentajeRadio_ArticulosDepartamentos] nvarchar(255) NULL,
-    [PorcentajeRadio_Comentarios] nvarchar(255) NULL,
-    [PorcentajeRadio_Suplementos] nvarchar(255) NULL,
+    [Bordes3D] bit NULL,
+    [Color_Fondo_Formulario] int NULL,
+    [Color_Fondo_ContenedorDepart] int NULL,
+    [Color_Fondo_ContenedorPLUs] int NULL,
+    [Color_Fondo_Maxipantalla] int NULL,
+    [Color_Fondo_Botonera] int NULL,
+    [Color_Calculadora_Fondo] int NULL,
+    [Color_Calculadora_PantallaFondo] int NULL,
+    [Color_Calculadora_PantallaTexto] int NULL,
+    [Color_Subtotal_Fondo] int NULL,
+    [Color_Subtotal_Texto] int NULL,
+    [Color_Opciones_Fondo] int NULL,
+    [Color_Opciones_Texto] int NULL,
+    [Color_LabelsInfo_Panel] int NULL,
+    [Color_LabelsInfo_Fondo] int NULL,
+    [Color_LabelsInfo_Texto] int NULL,
+    [Color_Comanda_Panel] int NULL,
+    [Color_ComandaInfo_Fondo] int NULL,
+    [Color_ComandaInfo_Texto] int NULL,
+    [Color_ComandaSubopcion_Fondo] int NULL,
+    [Color_ComandaSubopcion_Texto] int NULL,
+    [Tamanyo_Letra_Comanda] decimal(18, 0) NULL,
+    [Color_GridComanda_TextoRow] int NULL,
+    [Color_GridComanda_FondoRow] int NULL,
+    [Color_GridComanda_FondoRowAlternate] int NULL,
+    [Color_GridComanda_FondoRowSelected] int NULL,
+    [Color_GridComanda_TextoRowSelected] int NULL,
+    [Color_GridComanda_TextoNivel] int NULL,
+    [Color_GridComanda_FondoNivel] int NULL,
+    [Color_GridComanda_TextoHeader] int NULL,
+    [Color_GridComanda_FondoHeader1] int NULL,
+    [Color_GridComanda_FondoHeader2] int NULL,
+    [Color_Comentarios_Panel] int NULL,
+    [Color_Comentarios_Titulo_Fondo] int NULL,
+    [Color_Comentarios_Titulo_Texto] int NULL,
+    [Color_Comentarios_ContenedorGrupos] int NULL,
+    [Color_Comentarios_ContenedorComent] int NULL,
+    [Color_GridComent_TextoRow] int NULL,
+    [Color_GridComent_FondoRow] int NULL,
+    [Color_GridComent_FondoRowAlternate] int NULL,
+    [Color_GridComent_FondoRowSelected] int NULL,
+    [Color_GridComent_TextoRowSelected] int NULL,
+    [Color_GridComent_TextoHeader] int NULL,
+    [Color_GridComent_FondoHeader1] int NULL,
+    [Color_GridComent_FondoHeader2] int NULL,
+    [Color_Suplementos_Panel] int NULL,
+    [Color_Suplementos_Titulo_Fondo] int NULL,
+    [Color_Suplementos_Titulo_Texto] int NULL,
+    [Color_Suplementos_Subtotal_Fondo] int NULL,
+    [Color_Suplementos_Subtotal_Texto] int NULL,
+    [Color_Suplementos_ContenedorGrupos] int NULL,
+    [Color_Suplementos_ContenedorSuplem] int NULL,
+    [Color_GridSuple_TextoRow] int NULL,
+    [Color_GridSuple_FondoRow] int NULL,
+    [Color_GridSuple_FondoRowAlternate] int NULL,
+    [Color_GridSuple_FondoRowSelected] int NULL,
+    [Color_GridSuple_TextoRowSelected] int NULL,
+    [Color_GridSuple_TextoHeader] int NULL,
+    [Color_GridSuple_FondoHeader1] int NULL,
+    [Color_GridSuple_FondoHeader2] int NULL,
+    [ComandaApariencia_TipoLayout] int NULL,
+    [ComandaApariencia_MostrarCabecera] bit NULL,
+    [ComandaApariencia_TamanyoFuenteDescripcion] decimal(4, 2) NULL,
+    [ComandaApariencia_TamanyoFuente] decimal(4, 2) NULL,
+    [ComandaLayoutSerializado] varbinary(max) NULL,
+    [Color_BordeTecla_ArticulosDepartamentos] int NULL,
+    [Color_BordeTecla_Comentarios] int NULL,
+    [Color_BordeTecla_Suplementos] int NULL,
+    [PorcentajeRadio_ArticulosDepartamentos] int NULL,
+    [PorcentajeRadio_Comentarios] int NULL,
+    [PorcentajeRadio_Suplementos] int NULL,
     CONSTRAINT [PK_ColoresTpv] PRIMARY KEY ([Codigo])
 )
 GO
@@ -1867,16 +1867,16 @@ GO
 
 CREATE TABLE [dbo].[Comandas_Comentarios] (
     [Tipo] int NOT NULL,
-    [Salon_Barra] nvarchar(255) NOT NULL,
-    [Numero_Referencia] nvarchar(255) NOT NULL,
-    [Terminal] nvarchar(255) NOT NULL,
-    [Linea_Comandas] nvarchar(255) NOT NULL,
-    [Tipo_Desglose] nvarchar(255) NOT NULL,
-    [Linea_Desglose] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Codigo] nvarchar(255) NULL,
+    [Salon_Barra] decimal(3, 0) NOT NULL,
+    [Numero_Referencia] decimal(5, 0) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Linea_Comandas] decimal(5, 0) NOT NULL,
+    [Tipo_Desglose] decimal(1, 0) NOT NULL,
+    [Linea_Desglose] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo] decimal(4, 0) NULL,
     [Descripcion] varchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
     [GUID_Item] binary(max) NULL,
     CONSTRAINT [PK_Comandas_Comentarios] PRIMARY KEY ([Linea], [Linea_Comandas], [Linea_Desglose], [Numero_Referencia], [Salon_Barra], [Terminal], [Tipo], [Tipo_Desglose])
 )
@@ -1905,13 +1905,13 @@ GO
 
 CREATE TABLE [dbo].[Comandas_LotesNSerie] (
     [Tipo] int NOT NULL,
-    [Salon_Barra] nvarchar(255) NOT NULL,
-    [Numero_Referencia] nvarchar(255) NOT NULL,
-    [Terminal] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Sublinea] nvarchar(255) NOT NULL,
-    [PLU] nvarchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
+    [Salon_Barra] decimal(3, 0) NOT NULL,
+    [Numero_Referencia] decimal(5, 0) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Sublinea] decimal(5, 0) NOT NULL,
+    [PLU] decimal(13, 0) NULL,
+    [Unidades] decimal(14, 5) NULL,
     [Lote] varchar(255) NULL,
     [N_Serie] varchar(255) NULL,
     CONSTRAINT [PK_Comandas_LotesNSerie] PRIMARY KEY ([Linea], [Numero_Referencia], [Salon_Barra], [Sublinea], [Terminal], [Tipo])
@@ -1920,23 +1920,23 @@ GO
 
 CREATE TABLE [dbo].[Comandas_Menus] (
     [Tipo] int NOT NULL,
-    [Salon_Barra] nvarchar(255) NOT NULL,
-    [Numero_Referencia] nvarchar(255) NOT NULL,
-    [Terminal] nvarchar(255) NOT NULL,
-    [Linea_Comanda] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [IndexGrupo] nvarchar(255) NULL,
-    [PLU] nvarchar(255) NULL,
+    [Salon_Barra] decimal(3, 0) NOT NULL,
+    [Numero_Referencia] decimal(5, 0) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Linea_Comanda] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [IndexGrupo] decimal(1, 0) NULL,
+    [PLU] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
     [Descripcion_Cocina] varchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
-    [Suplemento] nvarchar(255) NULL,
-    [PMC] nvarchar(255) NULL,
-    [UPC] nvarchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Suplemento] decimal(14, 5) NULL,
+    [PMC] decimal(14, 5) NULL,
+    [UPC] decimal(14, 5) NULL,
     [Imp_Aux] varchar(255) NULL,
-    [Nivel_Impresion] nvarchar(255) NULL,
-    [Uds_Impre_Cocina] nvarchar(255) NULL,
-    [Precio_Para_Desglose] nvarchar(255) NULL,
+    [Nivel_Impresion] decimal(1, 0) NULL,
+    [Uds_Impre_Cocina] decimal(14, 5) NULL,
+    [Precio_Para_Desglose] decimal(14, 5) NULL,
     [GUID_Item] binary(max) NULL,
     [Comprobante_Emitido] bit NULL,
     [Linea_Aparcada] bit NULL,
@@ -1946,21 +1946,21 @@ GO
 
 CREATE TABLE [dbo].[Comandas_Packs] (
     [Tipo] int NOT NULL,
-    [Salon_Barra] nvarchar(255) NOT NULL,
-    [Numero_Referencia] nvarchar(255) NOT NULL,
-    [Terminal] nvarchar(255) NOT NULL,
-    [Linea_Comanda] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Grupo] nvarchar(255) NULL,
-    [PLU] nvarchar(255) NULL,
+    [Salon_Barra] decimal(3, 0) NOT NULL,
+    [Numero_Referencia] decimal(5, 0) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Linea_Comanda] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Grupo] decimal(1, 0) NULL,
+    [PLU] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
-    [Precio] nvarchar(255) NULL,
-    [Suplemento] nvarchar(255) NULL,
-    [Total_Linea] nvarchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Precio] decimal(14, 5) NULL,
+    [Suplemento] decimal(14, 5) NULL,
+    [Total_Linea] decimal(14, 5) NULL,
     [SumarPrecio] bit NULL,
-    [Uds_Impre_Cocina] nvarchar(255) NULL,
-    [Precio_Para_Desglose] nvarchar(255) NULL,
+    [Uds_Impre_Cocina] decimal(14, 5) NULL,
+    [Precio_Para_Desglose] decimal(14, 5) NULL,
     [GUID_Item] binary(max) NULL,
     [Descripcion_Ticket] varchar(255) NULL,
     [Descripcion_Cocina] varchar(255) NULL,
@@ -2040,17 +2040,17 @@ GO
 
 CREATE TABLE [dbo].[Comandas_Tratamientos] (
     [Tipo] int NOT NULL,
-    [Salon_Barra] nvarchar(255) NOT NULL,
-    [Numero_Referencia] nvarchar(255) NOT NULL,
-    [Terminal] nvarchar(255) NOT NULL,
-    [Linea_Comanda] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [PLU] nvarchar(255) NULL,
+    [Salon_Barra] decimal(3, 0) NOT NULL,
+    [Numero_Referencia] decimal(5, 0) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Linea_Comanda] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [PLU] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
-    [Precio] nvarchar(255) NULL,
-    [Total_Linea] nvarchar(255) NULL,
-    [Precio_Para_Desglose] nvarchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Precio] decimal(14, 5) NULL,
+    [Total_Linea] decimal(14, 5) NULL,
+    [Precio_Para_Desglose] decimal(14, 5) NULL,
     [Comprobante_Emitido] bit NULL,
     [Linea_Aparcada] bit NULL,
     CONSTRAINT [PK_Comandas_Tratamientos] PRIMARY KEY ([Linea], [Linea_Comanda], [Numero_Referencia], [Salon_Barra], [Terminal], [Tipo])
@@ -2153,7 +2153,7 @@ CREATE TABLE [dbo].[Conexiones] (
 GO
 
 CREATE TABLE [dbo].[Config_Adhoc] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(5, 0) NOT NULL,
     [Nexus_Activo] bit NULL,
     [Nexus_ApiKey] varchar(255) NULL,
     [Nexus_UrlApi] varchar(255) NULL,
@@ -2204,17 +2204,17 @@ CREATE TABLE [dbo].[Config_Android] (
 GO
 
 CREATE TABLE [dbo].[Config_AutoFactura] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(5, 0) NOT NULL,
     [Logo_Establecimiento] varchar(255) NULL,
     [Nombre_Establecimiento] varchar(255) NULL,
-    [Codigo_Config_Email] nvarchar(255) NULL,
+    [Codigo_Config_Email] decimal(6, 0) NULL,
     [Nif_Empresa] varchar(255) NULL,
-    [NumeroOrden] nvarchar(255) NULL,
+    [NumeroOrden] decimal(2, 0) NULL,
     [Identificador] varchar(255) NULL,
-    [Intervalo_ConsultaWeb] nvarchar(255) NULL,
+    [Intervalo_ConsultaWeb] decimal(3, 0) NULL,
     [Literal1] varchar(255) NULL,
     [Literal2] varchar(255) NULL,
-    [Terminal_Escucha] nvarchar(255) NULL,
+    [Terminal_Escucha] decimal(5, 0) NULL,
     CONSTRAINT [PK_Config_AutoFactura] PRIMARY KEY ([Codigo])
 )
 GO
@@ -2295,7 +2295,7 @@ CREATE TABLE [dbo].[Config_Balanzas] (
 GO
 
 CREATE TABLE [dbo].[Config_Bavel] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(5, 0) NOT NULL,
     [Directorio_Destino] varchar(255) NULL,
     [Emisor_ID] varchar(255) NULL,
     [Emisor_Nombre_Comercial] varchar(255) NULL,
@@ -2306,11 +2306,11 @@ CREATE TABLE [dbo].[Config_Bavel] (
     [Emisor_Provincia] varchar(255) NULL,
     [Emisor_CP] varchar(255) NULL,
     [Emisor_Pais] varchar(255) NULL,
-    [Tipo_Servicio] nvarchar(255) NULL,
+    [Tipo_Servicio] decimal(1, 0) NULL,
     [Comentario1] varchar(255) NULL,
     [Comentario2] varchar(255) NULL,
     [Comentario3] varchar(255) NULL,
-    [Tipo_Envio] nvarchar(255) NULL,
+    [Tipo_Envio] decimal(1, 0) NULL,
     [Login_Usuario] varchar(255) NULL,
     [Login_Password] varchar(255) NULL,
     CONSTRAINT [PK_Config_Bavel] PRIMARY KEY ([Codigo])
@@ -2439,20 +2439,20 @@ CREATE TABLE [dbo].[Config_CartaElectronica_Cabecera] (
 GO
 
 CREATE TABLE [dbo].[Config_ComuPDF] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,
     [Usuario] varchar(255) NULL,
     [Password] varchar(255) NULL,
     [ServidorPOP3] varchar(255) NULL,
-    [PuertoPOP3] nvarchar(255) NULL,
+    [PuertoPOP3] decimal(6, 0) NULL,
     [ServidorSMTP] varchar(255) NULL,
-    [PuertoSMTP] nvarchar(255) NULL,
+    [PuertoSMTP] decimal(6, 0) NULL,
     [Email] varchar(255) NULL,
-    [SmtpAut] nvarchar(255) NULL,
+    [SmtpAut] decimal(1, 0) NULL,
     [UsuarioAut] varchar(255) NULL,
     [PasswordAut] varchar(255) NULL,
-    [TipoSeguridadEntrada] nvarchar(255) NULL,
-    [TipoSeguridadSalida] nvarchar(255) NULL,
+    [TipoSeguridadEntrada] decimal(1, 0) NULL,
+    [TipoSeguridadSalida] decimal(1, 0) NULL,
     CONSTRAINT [PK_Config_ComuPDF] PRIMARY KEY ([Codigo])
 )
 GO
@@ -2486,15 +2486,15 @@ CREATE TABLE [dbo].[Config_ComuTerm] (
 GO
 
 CREATE TABLE [dbo].[Config_ConsultaStock_Lineas] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Nlinea] nvarchar(255) NOT NULL,
+    [Codigo] decimal(2, 0) NOT NULL,
+    [Nlinea] decimal(5, 0) NOT NULL,
     [Local] varchar(255) NULL,
-    [Prioridad] nvarchar(255) NULL,
+    [Prioridad] decimal(2, 0) NULL,
     [Ip] varchar(255) NULL,
     [InstanciaSQL] varchar(255) NULL,
     [Usuario] varchar(255) NULL,
     [Password] varchar(255) NULL,
-    [Multiempresa] nvarchar(255) NULL,
+    [Multiempresa] decimal(3, 0) NULL,
     CONSTRAINT [PK_Config_ConsultaStock_Lineas] PRIMARY KEY ([Codigo], [Nlinea])
 )
 GO
@@ -2516,11 +2516,11 @@ CREATE TABLE [dbo].[Config_ContadorInformes] (
 GO
 
 CREATE TABLE [dbo].[Config_CoverManager] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(3, 0) NOT NULL,
     [RestaurantID] varchar(255) NULL,
-    [Codigo_Articulo_Apertura] nvarchar(255) NULL,
-    [Codigo_FP_Cobros] nvarchar(255) NULL,
-    [SalonPorDefecto] nvarchar(255) NULL,
+    [Codigo_Articulo_Apertura] decimal(13, 0) NULL,
+    [Codigo_FP_Cobros] decimal(2, 0) NULL,
+    [SalonPorDefecto] decimal(3, 0) NULL,
     [IntentarAsociarAClienteBDP] bit NULL,
     CONSTRAINT [PK_Config_CoverManager] PRIMARY KEY ([Codigo])
 )
@@ -2543,10 +2543,10 @@ CREATE TABLE [dbo].[Config_ECI] (
 GO
 
 CREATE TABLE [dbo].[Config_Export] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,
-    [Term_ini] nvarchar(255) NULL,
-    [Term_fin] nvarchar(255) NULL,
+    [Term_ini] decimal(5, 0) NULL,
+    [Term_fin] decimal(5, 0) NULL,
     [Prefijo] varchar(255) NULL,
     [Ruta] varchar(255) NULL,
     [TB] bit NULL,
@@ -2560,7 +2560,7 @@ CREATE TABLE [dbo].[Config_Export] (
     [OD13] bit NULL,
     [OD14] bit NULL,
     [OD15] bit NULL,
-    [TipoExport] nvarchar(255) NULL,
+    [TipoExport] decimal(1, 0) NULL,
     [Albaranes_Compra] bit NULL,
     [Articulos] bit NULL,
     [Clientes] bit NULL,
@@ -2588,16 +2588,16 @@ CREATE TABLE [dbo].[Config_Export] (
 GO
 
 CREATE TABLE [dbo].[Config_Fidelizacion] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Por_Cada_x_Euros] nvarchar(255) NULL,
-    [Regalar_x_Puntos] nvarchar(255) NULL,
-    [Puntos_Minimos] nvarchar(255) NULL,
-    [Puntos_Extras] nvarchar(255) NULL,
-    [Importe_Superior_a] nvarchar(255) NULL,
-    [DarPuntos_CompraMinima] nvarchar(255) NULL,
+    [Codigo] decimal(2, 0) NOT NULL,
+    [Por_Cada_x_Euros] decimal(7, 2) NULL,
+    [Regalar_x_Puntos] decimal(7, 2) NULL,
+    [Puntos_Minimos] decimal(7, 2) NULL,
+    [Puntos_Extras] decimal(7, 2) NULL,
+    [Importe_Superior_a] decimal(7, 2) NULL,
+    [DarPuntos_CompraMinima] decimal(7, 2) NULL,
     [Emitir_Comprobante_Pago] bit NULL,
-    [Son_XX_Puntos] nvarchar(255) NULL,
-    [Cada_Centimo] nvarchar(255) NULL,
+    [Son_XX_Puntos] decimal(7, 2) NULL,
+    [Cada_Centimo] decimal(7, 0) NULL,
     [Conexion] varchar(255) NULL,
     [InstanciaSQL] varchar(255) NULL,
     [Password] varchar(255) NULL,
@@ -2765,7 +2765,7 @@ CREATE TABLE [dbo].[Config_Gstock] (
     [Client_secret] varchar(255) NULL,
     [FechaInicial] datetime NULL,
     [FechaSync] datetime NULL,
-    [SubirDatosTiempoReal] int NULL,
+    [SubirDatosTiempoReal] bit NULL,
     CONSTRAINT [PK_Config_Gstock] PRIMARY KEY ([Codigo])
 )
 GO
@@ -2898,19 +2898,19 @@ CREATE TABLE [dbo].[Config_Jalsavelnda] (
 GO
 
 CREATE TABLE [dbo].[Config_Jalterix] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(2, 0) NOT NULL,
     [ActivarJalterix] bit NULL,
     [IdEstablecimiento] varchar(255) NULL,
-    [PluRegalo1] nvarchar(255) NULL,
-    [PluRegalo2] nvarchar(255) NULL,
-    [PluRegalo3] nvarchar(255) NULL,
-    [PluRegalo4] nvarchar(255) NULL,
-    [PluRegalo5] nvarchar(255) NULL,
-    [PluRegalo6] nvarchar(255) NULL,
-    [PluRegalo7] nvarchar(255) NULL,
-    [PluRegalo8] nvarchar(255) NULL,
-    [PluRegalo9] nvarchar(255) NULL,
-    [PluRegalo10] nvarchar(255) NULL,
+    [PluRegalo1] decimal(13, 0) NULL,
+    [PluRegalo2] decimal(13, 0) NULL,
+    [PluRegalo3] decimal(13, 0) NULL,
+    [PluRegalo4] decimal(13, 0) NULL,
+    [PluRegalo5] decimal(13, 0) NULL,
+    [PluRegalo6] decimal(13, 0) NULL,
+    [PluRegalo7] decimal(13, 0) NULL,
+    [PluRegalo8] decimal(13, 0) NULL,
+    [PluRegalo9] decimal(13, 0) NULL,
+    [PluRegalo10] decimal(13, 0) NULL,
     CONSTRAINT [PK_Config_Jalterix] PRIMARY KEY ([Codigo])
 )
 GO
@@ -2927,10 +2927,10 @@ CREATE TABLE [dbo].[Config_Lapsopay] (
 GO
 
 CREATE TABLE [dbo].[Config_PGC] (
-    [Terminal] nvarchar(255) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
     [Cod_Departamento] varchar(255) NULL,
     [Proyecto] varchar(255) NULL,
-    [CodigoEmpresa] nvarchar(255) NULL,
+    [CodigoEmpresa] decimal(4, 0) NULL,
     [CodigoCanal] varchar(255) NULL,
     [IdDelegacion] varchar(255) NULL,
     [CodigoProyecto] varchar(255) NULL,
@@ -3002,12 +3002,12 @@ CREATE TABLE [dbo].[Config_PGC_Ivas_Gestion] (
 GO
 
 CREATE TABLE [dbo].[Config_PuestaAceroDis] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Opcion_Puesta_A_Cero_Perchas] nvarchar(255) NULL,
-    [Dias_Antes_Perchas] nvarchar(255) NULL,
+    [Codigo] decimal(2, 0) NOT NULL,
+    [Opcion_Puesta_A_Cero_Perchas] decimal(1, 0) NULL,
+    [Dias_Antes_Perchas] decimal(2, 0) NULL,
     [PassWord_Perchas] varchar(255) NULL,
-    [Opcion_Puesta_A_Cero_Consumiciones] nvarchar(255) NULL,
-    [Dias_Antes_Consumiciones] nvarchar(255) NULL,
+    [Opcion_Puesta_A_Cero_Consumiciones] decimal(1, 0) NULL,
+    [Dias_Antes_Consumiciones] decimal(2, 0) NULL,
     [PassWord_Consumiciones] varchar(255) NULL,
     CONSTRAINT [PK_Config_PuestaAceroDis] PRIMARY KEY ([Codigo])
 )
@@ -3074,25 +3074,25 @@ CREATE TABLE [dbo].[Config_RemesasHos] (
 GO
 
 CREATE TABLE [dbo].[Config_Reservas_Cabecera] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Hora_inicial] nvarchar(255) NULL,
-    [Hora_Final] nvarchar(255) NULL,
-    [Intervalo] nvarchar(255) NULL,
-    [Control_Cantidad] nvarchar(255) NULL,
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Hora_inicial] decimal(2, 0) NULL,
+    [Hora_Final] decimal(2, 0) NULL,
+    [Intervalo] decimal(1, 0) NULL,
+    [Control_Cantidad] decimal(1, 0) NULL,
     [FechaActual_PorDefecto] bit NULL,
     CONSTRAINT [PK_Config_Reservas_Cabecera] PRIMARY KEY ([Codigo])
 )
 GO
 
 CREATE TABLE [dbo].[Config_SegurWifi] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(2, 0) NOT NULL,
     [ActivarSegurWifi] bit NULL,
     [NombrePortal] varchar(255) NULL,
-    [Por_Cada_x_Euros] nvarchar(255) NULL,
-    [Dar_x_Minutos] nvarchar(255) NULL,
-    [ConsumoMinimo] nvarchar(255) NULL,
+    [Por_Cada_x_Euros] decimal(7, 2) NULL,
+    [Dar_x_Minutos] decimal(2, 0) NULL,
+    [ConsumoMinimo] decimal(7, 2) NULL,
     [RedondearAlAlza] bit NULL,
-    [Contador] nvarchar(255) NULL,
+    [Contador] decimal(6, 0) NULL,
     CONSTRAINT [PK_Config_SegurWifi] PRIMARY KEY ([Codigo])
 )
 GO
@@ -3142,27 +3142,27 @@ CREATE TABLE [dbo].[Config_SuTurno] (
 GO
 
 CREATE TABLE [dbo].[Config_SyleNex] (
-    [Perfil] nvarchar(255) NOT NULL,
+    [Perfil] decimal(5, 0) NOT NULL,
     [Nombre_Establicimiento] varchar(255) NULL,
     [IP_Publica] varchar(255) NULL,
     [MostrarDesc_SelecIdioma] bit NULL,
-    [Empleado] nvarchar(255) NULL,
-    [Terminal_Asociado] nvarchar(255) NULL,
-    [Tipo_Cierre] nvarchar(255) NULL,
+    [Empleado] decimal(6, 0) NULL,
+    [Terminal_Asociado] decimal(5, 0) NULL,
+    [Tipo_Cierre] decimal(1, 0) NULL,
     [Descripcion] varchar(255) NULL,
-    [Longitud] nvarchar(255) NULL,
-    [Latitud] nvarchar(255) NULL,
-    [PuertoPublico] nvarchar(255) NULL,
+    [Longitud] decimal(10, 7) NULL,
+    [Latitud] decimal(10, 7) NULL,
+    [PuertoPublico] decimal(6, 0) NULL,
     [Login] varchar(255) NULL,
     [Password] varchar(255) NULL,
     [LlamarAlCamarero] bit NULL,
     [PedirPagarPorSeparado] bit NULL,
     [ImagenPortada] varchar(255) NULL,
-    [RadioPermitido] nvarchar(255) NULL,
+    [RadioPermitido] decimal(3, 0) NULL,
     [Url_ConcidionesCompra] varchar(255) NULL,
-    [Forma_Pago] nvarchar(255) NULL,
+    [Forma_Pago] decimal(2, 0) NULL,
     [PermitirPagarPorPartes] bit NULL,
-    [Tipo_Funcionamiento] nvarchar(255) NULL,
+    [Tipo_Funcionamiento] decimal(1, 0) NULL,
     [ActivarModoTest] bit NULL,
     [Razon_Social] varchar(255) NULL,
     [Direccion] varchar(255) NULL,
@@ -3177,14 +3177,14 @@ CREATE TABLE [dbo].[Config_SyleNex] (
 GO
 
 CREATE TABLE [dbo].[Config_TraspasoHotel] (
-    [Terminal] nvarchar(255) NOT NULL,
-    [TipoTraspaso] nvarchar(255) NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [TipoTraspaso] decimal(1, 0) NULL,
     [Ruta] varchar(255) NULL,
     [CodigoServicio] varchar(255) NULL,
     [DescripcionServicio] varchar(255) NULL,
-    [CargarBaseTotal] nvarchar(255) NULL,
+    [CargarBaseTotal] decimal(1, 0) NULL,
     [Servidor] varchar(255) NULL,
-    [Puerto] nvarchar(255) NULL,
+    [Puerto] decimal(6, 0) NULL,
     [DesglosarBases] bit NULL,
     [Incluir_NumTicket_EnCargos] bit NULL,
     [ActivatOpcionFicheroHabitaciones] bit NULL,
@@ -3201,9 +3201,9 @@ CREATE TABLE [dbo].[Config_TraspasoHotel] (
     [Brimetia_user] varchar(255) NULL,
     [Ulyses_password] nvarchar(255) NULL,
     [Brimetia_URL] varchar(255) NULL,
-    [Brimetia_chainId] nvarchar(255) NULL,
-    [Brimetia_propertyId] nvarchar(255) NULL,
-    [Brimetia_productId] nvarchar(255) NULL,
+    [Brimetia_chainId] decimal(9, 0) NULL,
+    [Brimetia_propertyId] decimal(9, 0) NULL,
+    [Brimetia_productId] decimal(9, 0) NULL,
     [Brimetia_productIdname] varchar(255) NULL,
     [Brimetia_password] varchar(255) NULL,
     [Ulyses_propertyId] nvarchar(255) NULL,
@@ -3373,9 +3373,9 @@ CREATE TABLE [dbo].[Config_WebService_Servidores] (
 GO
 
 CREATE TABLE [dbo].[Config_WebService_Usuarios] (
-    [Terminal] nvarchar(255) NOT NULL,
-    [LineaServidor] nvarchar(255) NOT NULL,
-    [LineaUsuario] nvarchar(255) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [LineaServidor] decimal(5, 0) NOT NULL,
+    [LineaUsuario] decimal(5, 0) NOT NULL,
     [Login] varchar(255) NULL,
     [Password] varchar(255) NULL,
     [ConControlEmpleado] bit NULL,
@@ -3384,14 +3384,14 @@ CREATE TABLE [dbo].[Config_WebService_Usuarios] (
 GO
 
 CREATE TABLE [dbo].[Config_Wifisafe] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [ActivarWifisafe] nvarchar(255) NULL,
+    [Codigo] decimal(2, 0) NOT NULL,
+    [ActivarWifisafe] bit NULL,
     [Adm] nvarchar(255) NULL,
     [Pwd] nvarchar(255) NULL,
-    [Por_Cada_x_Euros] nvarchar(255) NULL,
-    [Dar_x_Unidades] nvarchar(255) NULL,
-    [Del_Plan_x] nvarchar(255) NULL,
-    [ConsumoMinimo] nvarchar(255) NULL,
+    [Por_Cada_x_Euros] decimal(7, 2) NULL,
+    [Dar_x_Unidades] decimal(2, 0) NULL,
+    [Del_Plan_x] decimal(2, 0) NULL,
+    [ConsumoMinimo] decimal(7, 2) NULL,
     [Gateway] nvarchar(255) NULL,
     CONSTRAINT [PK_Config_Wifisafe] PRIMARY KEY ([Codigo])
 )
@@ -3404,7 +3404,7 @@ CREATE TABLE [dbo].[Config_Zerosix] (
     [Token] varchar(255) NULL,
     [ActivarLog] bit NULL,
     [ApiUri] varchar(255) NULL,
-    [Tipo] nvarchar(255) NULL,
+    [Tipo] decimal(3, 0) NULL,
     [ApiUri2] varchar(255) NULL,
     CONSTRAINT [PK_Config_Zerosix] PRIMARY KEY ([Codigo])
 )
@@ -3504,7 +3504,7 @@ CREATE TABLE [dbo].[Control_AlmacenVirtual_Lineas] (
 GO
 
 CREATE TABLE [dbo].[Control_PGC] (
-    [Terminal] nvarchar(255) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
     [Fecha] datetime NOT NULL,
     [Serie] varchar(255) NOT NULL,
     [Tic_Barra] bit NULL,
@@ -3968,19 +3968,19 @@ GO
 
 CREATE TABLE [dbo].[Documentos_Pagos] (
     [Serie] varchar(255) NOT NULL,
-    [Numero] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Forma_Pago] nvarchar(255) NULL,
-    [Importe_Pago] nvarchar(255) NULL,
+    [Numero] decimal(8, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Forma_Pago] decimal(2, 0) NULL,
+    [Importe_Pago] decimal(14, 5) NULL,
     [Fecha_Pago] datetime NULL,
-    [TPV_Pago] nvarchar(255) NULL,
+    [TPV_Pago] decimal(5, 0) NULL,
     [Pago_Aplazado] bit NULL,
     [Cobro_De_Remesa_Pago] bit NULL,
     [IdPago] varchar(255) NULL,
     [Estado] int NULL,
-    [Empleado] nvarchar(255) NULL,
-    [Entregado] nvarchar(255) NULL,
-    [Cambio] nvarchar(255) NULL,
+    [Empleado] decimal(6, 0) NULL,
+    [Entregado] decimal(14, 5) NULL,
+    [Cambio] decimal(14, 5) NULL,
     [MetaInfo] varchar(255) NULL,
     [Origen] int NULL,
     [Devolucion] int NULL,
@@ -4128,14 +4128,14 @@ CREATE TABLE [dbo].[ExportacionInstantaneaTickets] (
 GO
 
 CREATE TABLE [dbo].[Fabricacion_Cabecera] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
     [Fecha_Control] datetime NULL,
-    [Estado_Fabricacion] nvarchar(255) NULL,
+    [Estado_Fabricacion] decimal(1, 0) NULL,
     [Fecha_Fabricacion] datetime NULL,
-    [Motivo_Regularizacion] nvarchar(255) NULL,
+    [Motivo_Regularizacion] decimal(2, 0) NULL,
     [Observaciones] varchar(255) NULL,
-    [Almacen_Destino] nvarchar(255) NULL,
-    [Almacen_Origen] nvarchar(255) NULL,
+    [Almacen_Destino] decimal(6, 0) NULL,
+    [Almacen_Origen] decimal(6, 0) NULL,
     [Enviado_Comunicaciones] bit NULL,
     CONSTRAINT [PK_Fabricacion_Cabecera] PRIMARY KEY ([Codigo])
 )
@@ -4167,12 +4167,12 @@ GO
 
 CREATE TABLE [dbo].[Fabricaciones_Sublineas] (
     [Fecha] datetime NULL,
-    [Linea] nvarchar(255) NULL,
-    [Sublinea] nvarchar(255) NULL,
-    [Cod_Articulo_Fabricado] nvarchar(255) NULL,
+    [Linea] decimal(5, 0) NULL,
+    [Sublinea] decimal(5, 0) NULL,
+    [Cod_Articulo_Fabricado] decimal(13, 0) NULL,
     [Lote_Articulo_Fabricado] varchar(255) NULL,
-    [Orden_Fabricacion] nvarchar(255) NULL,
-    [Cod_Articulo_Ingrediente] nvarchar(255) NULL,
+    [Orden_Fabricacion] decimal(6, 0) NULL,
+    [Cod_Articulo_Ingrediente] decimal(13, 0) NULL,
     [Lote_Ingrediente] varchar(255) NULL
 )
 GO
@@ -4285,15 +4285,15 @@ GO
 
 CREATE TABLE [dbo].[FacturasSustitutivas_Cabecera] (
     [Serie] varchar(255) NOT NULL,
-    [Numero] nvarchar(255) NOT NULL,
+    [Numero] decimal(8, 0) NOT NULL,
     [Fecha] datetime NULL,
-    [Codigo_Cliente] nvarchar(255) NULL,
+    [Codigo_Cliente] decimal(6, 0) NULL,
     [Nombre_Cliente] varchar(255) NULL,
     [Direccion_Cliente] varchar(255) NULL,
     [CP_Cliente] varchar(255) NULL,
     [Poblacion_Cliente] varchar(255) NULL,
     [NIF_Cliente] varchar(255) NULL,
-    [TipoDocumento_Cliente] nvarchar(255) NULL,
+    [TipoDocumento_Cliente] decimal(1, 0) NULL,
     [CodigoPaisResidencia_Cliente] int NULL,
     [ControlFiscalIdentificativo] varchar(255) NULL,
     [ControlFiscalQR] varchar(255) NULL,
@@ -4555,14 +4555,14 @@ CREATE TABLE [dbo].[Gastos_Cabecera] (
 GO
 
 CREATE TABLE [dbo].[Gastos_Lineas] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
     [Fecha] datetime NULL,
-    [Importe] nvarchar(255) NULL,
+    [Importe] decimal(14, 5) NULL,
     [Transferencia] bit NULL,
-    [Medio_De_pago] nvarchar(255) NULL,
+    [Medio_De_pago] decimal(2, 0) NULL,
     [Desc_MedioPago] varchar(255) NULL,
-    [Num_Transferencia] nvarchar(255) NULL,
+    [Num_Transferencia] decimal(6, 0) NULL,
     [Pagado] bit NULL,
     [Fecha_Pago] datetime NULL,
     [Cuenta_Bancaria] varchar(255) NULL,
@@ -4572,7 +4572,7 @@ CREATE TABLE [dbo].[Gastos_Lineas] (
 GO
 
 CREATE TABLE [dbo].[GrupoComentarios] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(2, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,
     [Linea_grafica1] varchar(255) NULL,
     [Linea_grafica2] varchar(255) NULL,
@@ -4586,9 +4586,9 @@ CREATE TABLE [dbo].[GrupoComentarios] (
 GO
 
 CREATE TABLE [dbo].[Grupos_De_Terminales_Lineas] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Terminal] nvarchar(255) NULL,
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Terminal] decimal(5, 0) NULL,
     CONSTRAINT [PK_Grupos_De_Terminales_Lineas] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
@@ -4611,19 +4611,19 @@ CREATE TABLE [dbo].[GruposMenu] (
 GO
 
 CREATE TABLE [dbo].[Historico_BalanzasEmpaquetado] (
-    [Num_Movimiento] nvarchar(255) NOT NULL,
-    [Terminal] nvarchar(255) NULL,
+    [Num_Movimiento] decimal(10, 0) NOT NULL,
+    [Terminal] decimal(6, 0) NULL,
     [Fecha] datetime NULL,
     [Hora] datetime NULL,
-    [Codigo_Articulo] nvarchar(255) NULL,
+    [Codigo_Articulo] decimal(13, 0) NULL,
     [Desc_Articulo] varchar(255) NULL,
-    [Peso] nvarchar(255) NULL,
-    [Precio_Kilo] nvarchar(255) NULL,
-    [Importe_Total] nvarchar(255) NULL,
-    [Tara] nvarchar(255) NULL,
+    [Peso] decimal(14, 5) NULL,
+    [Precio_Kilo] decimal(14, 5) NULL,
+    [Importe_Total] decimal(14, 5) NULL,
+    [Tara] decimal(14, 5) NULL,
     [Num_Transaccion] varchar(255) NULL,
     [Empaquetado_Autoventa] varchar(255) NULL,
-    [NumeroEtiquetas] nvarchar(255) NULL,
+    [NumeroEtiquetas] decimal(3, 0) NULL,
     CONSTRAINT [PK_Historico_BalanzasEmpaquetado] PRIMARY KEY ([Num_Movimiento])
 )
 GO
@@ -4680,9 +4680,9 @@ GO
 
 CREATE TABLE [dbo].[HistoricoLineas] (
     [NumComandaHistorico] int NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
     [Nivel] tinyint NULL,
-    [Unidades] nvarchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
     [Descripcion] varchar(255) NULL,
     [Pasado] bit NULL,
     [Anulado] bit NULL,
@@ -4860,12 +4860,12 @@ CREATE TABLE [dbo].[Informes_Automaticos] (
 GO
 
 CREATE TABLE [dbo].[Jalsavelnda_Mensajes] (
-    [Codigo_Terminal] nvarchar(255) NOT NULL,
-    [Tipo] nvarchar(255) NOT NULL,
-    [Salon] nvarchar(255) NOT NULL,
-    [Mesa] nvarchar(255) NOT NULL,
-    [FechaHora] nvarchar(255) NOT NULL,
-    [Leido] nvarchar(255) NULL,
+    [Codigo_Terminal] int NOT NULL,
+    [Tipo] int NOT NULL,
+    [Salon] int NOT NULL,
+    [Mesa] int NOT NULL,
+    [FechaHora] datetime NOT NULL,
+    [Leido] bit NULL,
     [Mensaje] nvarchar(255) NULL,
     CONSTRAINT [PK_Jalsavelnda_Mensajes] PRIMARY KEY ([Codigo_Terminal], [FechaHora], [Mesa], [Salon], [Tipo])
 )
@@ -4914,7 +4914,7 @@ GO
 
 CREATE TABLE [dbo].[LineasTraspasos] (
     [IdLineaComanda] int NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
     [NumReferenciaMesa] int NULL,
     [NumSalon] int NULL,
     [Descripcion] varchar(255) NULL,
@@ -4925,7 +4925,7 @@ CREATE TABLE [dbo].[LineasTraspasos] (
 GO
 
 CREATE TABLE [dbo].[Lotes_Lineas] (
-    [Articulo] nvarchar(255) NOT NULL,
+    [Articulo] decimal(13, 0) NOT NULL,
     [Lote] varchar(255) NOT NULL,
     [Fecha_Caducidad] datetime NULL,
     [Caducidad] varchar(255) NULL,
@@ -4994,14 +4994,14 @@ GO
 
 CREATE TABLE [dbo].[Lotes_Traspasos_Lineas] (
     [Fecha] datetime NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Cod_Articulo] nvarchar(255) NULL,
-    [Uds] nvarchar(255) NULL,
-    [Almacen] nvarchar(255) NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NULL,
+    [Uds] decimal(14, 5) NULL,
+    [Almacen] decimal(6, 0) NULL,
     [Lote] varchar(255) NULL,
     [Trasp_Comunicaciones] bit NULL,
     [Fecha_Trasp_Comunicaciones] datetime NULL,
-    [Uds_Lote_Trazabilidad] nvarchar(255) NULL,
+    [Uds_Lote_Trazabilidad] decimal(14, 5) NULL,
     CONSTRAINT [PK_Lotes_Traspasos_Lineas] PRIMARY KEY ([Fecha], [Linea])
 )
 GO
@@ -5103,7 +5103,7 @@ CREATE TABLE [dbo].[Modistas] (
 GO
 
 CREATE TABLE [dbo].[Monedas] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(2, 0) NOT NULL,
     [Moneda1] varchar(255) NULL,
     [Moneda2] varchar(255) NULL,
     [Moneda3] varchar(255) NULL,
@@ -5122,47 +5122,47 @@ CREATE TABLE [dbo].[Monedas] (
     [Moneda16] varchar(255) NULL,
     [Moneda17] varchar(255) NULL,
     [Moneda18] varchar(255) NULL,
-    [Unidad_Multiplicar1] nvarchar(255) NULL,
-    [Unidad_Multiplicar2] nvarchar(255) NULL,
-    [Unidad_Multiplicar3] nvarchar(255) NULL,
-    [Unidad_Multiplicar4] nvarchar(255) NULL,
-    [Unidad_Multiplicar5] nvarchar(255) NULL,
-    [Unidad_Multiplicar6] nvarchar(255) NULL,
-    [Unidad_Multiplicar7] nvarchar(255) NULL,
-    [Unidad_Multiplicar8] nvarchar(255) NULL,
-    [Unidad_Multiplicar9] nvarchar(255) NULL,
-    [Unidad_Multiplicar10] nvarchar(255) NULL,
-    [Unidad_Multiplicar11] nvarchar(255) NULL,
-    [Unidad_Multiplicar12] nvarchar(255) NULL,
-    [Unidad_Multiplicar13] nvarchar(255) NULL,
-    [Unidad_Multiplicar14] nvarchar(255) NULL,
-    [Unidad_Multiplicar15] nvarchar(255) NULL,
-    [Unidad_Multiplicar16] nvarchar(255) NULL,
-    [Unidad_Multiplicar17] nvarchar(255) NULL,
-    [Unidad_Multiplicar18] nvarchar(255) NULL,
+    [Unidad_Multiplicar1] decimal(6, 2) NULL,
+    [Unidad_Multiplicar2] decimal(6, 2) NULL,
+    [Unidad_Multiplicar3] decimal(6, 2) NULL,
+    [Unidad_Multiplicar4] decimal(6, 2) NULL,
+    [Unidad_Multiplicar5] decimal(6, 2) NULL,
+    [Unidad_Multiplicar6] decimal(6, 2) NULL,
+    [Unidad_Multiplicar7] decimal(6, 2) NULL,
+    [Unidad_Multiplicar8] decimal(6, 2) NULL,
+    [Unidad_Multiplicar9] decimal(6, 2) NULL,
+    [Unidad_Multiplicar10] decimal(6, 2) NULL,
+    [Unidad_Multiplicar11] decimal(6, 2) NULL,
+    [Unidad_Multiplicar12] decimal(6, 2) NULL,
+    [Unidad_Multiplicar13] decimal(6, 2) NULL,
+    [Unidad_Multiplicar14] decimal(6, 2) NULL,
+    [Unidad_Multiplicar15] decimal(6, 2) NULL,
+    [Unidad_Multiplicar16] decimal(6, 2) NULL,
+    [Unidad_Multiplicar17] decimal(6, 2) NULL,
+    [Unidad_Multiplicar18] decimal(6, 2) NULL,
     CONSTRAINT [PK_Monedas] PRIMARY KEY ([Codigo])
 )
 GO
 
 CREATE TABLE [dbo].[NSerie_Lineas] (
-    [Articulo] nvarchar(255) NOT NULL,
+    [Articulo] decimal(13, 0) NOT NULL,
     [N_Serie] varchar(255) NOT NULL,
-    [Id] nvarchar(255) NOT NULL,
-    [Tipo_Movimiento] nvarchar(255) NULL,
+    [Id] decimal(5, 0) NOT NULL,
+    [Tipo_Movimiento] decimal(1, 0) NULL,
     [N_Serie_Alba] varchar(255) NULL,
-    [Codigo] nvarchar(255) NULL,
-    [N_Linea] nvarchar(255) NULL,
+    [Codigo] decimal(6, 0) NULL,
+    [N_Linea] decimal(5, 0) NULL,
     [Fecha] datetime NULL,
-    [Alma_Ent] nvarchar(255) NULL,
-    [Alma_Sal] nvarchar(255) NULL,
+    [Alma_Ent] decimal(6, 0) NULL,
+    [Alma_Sal] decimal(6, 0) NULL,
     [Signo] int NULL,
     CONSTRAINT [PK_NSerie_Lineas] PRIMARY KEY ([Articulo], [Id], [N_Serie])
 )
 GO
 
 CREATE TABLE [dbo].[ParamCintaDeControl] (
-    [CodTerminal] nvarchar(255) NOT NULL,
-    [CodImpresora] nvarchar(255) NULL,
+    [CodTerminal] decimal(5, 0) NOT NULL,
+    [CodImpresora] decimal(2, 0) NULL,
     [Directorio_Disco] varchar(255) NULL,
     [TB_Disenyo_Pantalla] varchar(255) NULL,
     [TB_Disenyo_Impresora] varchar(255) NULL,
@@ -5526,15 +5526,15 @@ GO
 
 CREATE TABLE [dbo].[Pedidos_Sublineas_TyC] (
     [Serie_Pedido] varchar(255) NOT NULL,
-    [Cod_Pedido] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Cod_Articulo] nvarchar(255) NOT NULL,
-    [D1] nvarchar(255) NOT NULL,
-    [D2] nvarchar(255) NOT NULL,
-    [D3] nvarchar(255) NOT NULL,
-    [Uds] nvarchar(255) NULL,
-    [Uds_Servidas] nvarchar(255) NULL,
-    [Uds_Pendientes] nvarchar(255) NULL,
+    [Cod_Pedido] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NOT NULL,
+    [D1] decimal(5, 0) NOT NULL,
+    [D2] decimal(5, 0) NOT NULL,
+    [D3] decimal(5, 0) NOT NULL,
+    [Uds] decimal(14, 5) NULL,
+    [Uds_Servidas] decimal(14, 5) NULL,
+    [Uds_Pendientes] decimal(14, 5) NULL,
     CONSTRAINT [PK_Pedidos_Sublineas_TyC] PRIMARY KEY ([Cod_Articulo], [Cod_Pedido], [D1], [D2], [D3], [Linea], [Serie_Pedido])
 )
 GO
@@ -5644,19 +5644,19 @@ GO
 
 CREATE TABLE [dbo].[PedidosProgramadosVenta_Lineas] (
     [Serie] varchar(255) NOT NULL,
-    [Num_Pedido] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Articulo] nvarchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
-    [Precio] nvarchar(255) NULL,
-    [Dto1] nvarchar(255) NULL,
-    [Dto2] nvarchar(255) NULL,
-    [Total] nvarchar(255) NULL,
-    [Porcen_Iva] nvarchar(255) NULL,
-    [Iva] nvarchar(255) NULL,
-    [Porcen_Recargo] nvarchar(255) NULL,
+    [Num_Pedido] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Precio] decimal(14, 5) NULL,
+    [Dto1] decimal(5, 2) NULL,
+    [Dto2] decimal(5, 2) NULL,
+    [Total] decimal(14, 5) NULL,
+    [Porcen_Iva] decimal(5, 2) NULL,
+    [Iva] decimal(2, 0) NULL,
+    [Porcen_Recargo] decimal(5, 2) NULL,
     [Nombre_Representante] varchar(255) NULL,
-    [Representante] nvarchar(255) NULL,
+    [Representante] decimal(4, 0) NULL,
     [Descripcion] varchar(255) NULL,
     CONSTRAINT [PK_PedidosProgramadosVenta_Lineas] PRIMARY KEY ([Linea], [Num_Pedido], [Serie])
 )
@@ -5800,18 +5800,18 @@ CREATE TABLE [dbo].[PedidosVenta_SubLineas_TyC] (
 GO
 
 CREATE TABLE [dbo].[Percha] (
-    [Guardarropa_Codigo] nvarchar(255) NOT NULL,
-    [Numero] nvarchar(255) NOT NULL,
+    [Guardarropa_Codigo] decimal(2, 0) NOT NULL,
+    [Numero] decimal(4, 0) NOT NULL,
     [Ocupada] bit NULL,
     [DocSerie] varchar(255) NULL,
-    [DocTipo] nvarchar(255) NULL,
-    [DocNumero] nvarchar(255) NULL,
-    [DocTerminal] nvarchar(255) NULL,
+    [DocTipo] decimal(1, 0) NULL,
+    [DocNumero] decimal(6, 0) NULL,
+    [DocTerminal] decimal(5, 0) NULL,
     [DocFecha] datetime NULL,
-    [DocLinea] nvarchar(255) NULL,
+    [DocLinea] decimal(6, 0) NULL,
     [FechaYHora] datetime NULL,
-    [NumImpresiones] nvarchar(255) NULL,
-    [Numero_Prendas] nvarchar(255) NULL,
+    [NumImpresiones] decimal(2, 0) NULL,
+    [Numero_Prendas] decimal(2, 0) NULL,
     CONSTRAINT [PK_Percha] PRIMARY KEY ([Guardarropa_Codigo], [Numero])
 )
 GO
@@ -5910,16 +5910,16 @@ CREATE TABLE [dbo].[PerfilReservas_Lineas] (
 GO
 
 CREATE TABLE [dbo].[Planning_Cita] (
-    [CodPlanning] nvarchar(255) NOT NULL,
-    [LinHorario] nvarchar(255) NOT NULL,
-    [LinServicioEmpleado] nvarchar(255) NOT NULL,
+    [CodPlanning] decimal(2, 0) NOT NULL,
+    [LinHorario] decimal(5, 0) NOT NULL,
+    [LinServicioEmpleado] decimal(5, 0) NOT NULL,
     [Fecha] datetime NOT NULL,
-    [CodEmpleado] nvarchar(255) NULL,
-    [CodCliente] nvarchar(255) NULL,
+    [CodEmpleado] decimal(6, 0) NULL,
+    [CodCliente] decimal(6, 0) NULL,
     [NombreCliente] varchar(255) NULL,
-    [LinHorarioFin] nvarchar(255) NULL,
+    [LinHorarioFin] decimal(5, 0) NULL,
     [Bloqueado] bit NULL,
-    [LinServicioEmpleadoFin] nvarchar(255) NULL,
+    [LinServicioEmpleadoFin] decimal(5, 0) NULL,
     [Descripcion] varchar(255) NULL,
     [Traspasada_A_Comanda] bit NULL,
     [Es_Bloqueo_Empleado] bit NULL,
@@ -5949,13 +5949,13 @@ CREATE TABLE [dbo].[Planning_Cita_Anulacion] (
 GO
 
 CREATE TABLE [dbo].[Planning_Cita_Articulo] (
-    [CodPlanning] nvarchar(255) NOT NULL,
-    [LinHorario] nvarchar(255) NOT NULL,
-    [LinServicioEmpleado] nvarchar(255) NOT NULL,
+    [CodPlanning] decimal(2, 0) NOT NULL,
+    [LinHorario] decimal(5, 0) NOT NULL,
+    [LinServicioEmpleado] decimal(5, 0) NOT NULL,
     [Fecha] datetime NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Unidades] nvarchar(255) NULL,
-    [CodArticulo] nvarchar(255) NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [CodArticulo] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
     CONSTRAINT [PK_Planning_Cita_Articulo] PRIMARY KEY ([CodPlanning], [Fecha], [LinHorario], [LinServicioEmpleado], [Linea])
 )
@@ -6163,12 +6163,12 @@ CREATE TABLE [dbo].[PlantillaLineC] (
 GO
 
 CREATE TABLE [dbo].[Plantillas_PedAlba_Lineas] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Cod_Articulo] nvarchar(255) NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
-    [Num_Coeficiente] nvarchar(255) NULL,
-    [Coeficiente] nvarchar(255) NULL,
+    [Num_Coeficiente] decimal(2, 0) NULL,
+    [Coeficiente] decimal(14, 5) NULL,
     [Articulo_TyC] bit NULL,
     CONSTRAINT [PK_Plantillas_PedAlba_Lineas] PRIMARY KEY ([Codigo], [Linea])
 )
@@ -6211,7 +6211,7 @@ CREATE TABLE [dbo].[PlantillasRecurrentes_Lineas] (
 GO
 
 CREATE TABLE [dbo].[PlantillaTAC] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(6, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,
     [Tipo] smallint NULL,
     [Ruta] varchar(255) NULL,
@@ -6247,78 +6247,78 @@ CREATE TABLE [dbo].[Precios_Temporales] (
 GO
 
 CREATE TABLE [dbo].[PreciosProgramados_Lineas] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Perfil] nvarchar(255) NOT NULL,
-    [Tipo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Articulo] nvarchar(255) NULL,
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Perfil] decimal(3, 0) NOT NULL,
+    [Tipo] decimal(1, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NULL,
     [Descripcion] nvarchar(255) NULL,
-    [Pvp1] nvarchar(255) NULL,
-    [Pvp2] nvarchar(255) NULL,
-    [Pvp3] nvarchar(255) NULL,
-    [Pvp4] nvarchar(255) NULL,
-    [Pvp5] nvarchar(255) NULL,
-    [Pvp1_Proporcion2] nvarchar(255) NULL,
-    [Pvp1_Proporcion3] nvarchar(255) NULL,
-    [Pvp1_Proporcion4] nvarchar(255) NULL,
-    [Pvp1_Proporcion5] nvarchar(255) NULL,
-    [Pvp1_Proporcion6] nvarchar(255) NULL,
-    [Pvp1_Proporcion7] nvarchar(255) NULL,
-    [Pvp1_Proporcion8] nvarchar(255) NULL,
-    [Pvp1_Proporcion9] nvarchar(255) NULL,
-    [Pvp2_Proporcion2] nvarchar(255) NULL,
-    [Pvp2_Proporcion3] nvarchar(255) NULL,
-    [Pvp2_Proporcion4] nvarchar(255) NULL,
-    [Pvp2_Proporcion5] nvarchar(255) NULL,
-    [Pvp2_Proporcion6] nvarchar(255) NULL,
-    [Pvp2_Proporcion7] nvarchar(255) NULL,
-    [Pvp2_Proporcion8] nvarchar(255) NULL,
-    [Pvp2_Proporcion9] nvarchar(255) NULL,
-    [Pvp3_Proporcion2] nvarchar(255) NULL,
-    [Pvp3_Proporcion3] nvarchar(255) NULL,
-    [Pvp3_Proporcion4] nvarchar(255) NULL,
-    [Pvp3_Proporcion5] nvarchar(255) NULL,
-    [Pvp3_Proporcion6] nvarchar(255) NULL,
-    [Pvp3_Proporcion7] nvarchar(255) NULL,
-    [Pvp3_Proporcion8] nvarchar(255) NULL,
-    [Pvp3_Proporcion9] nvarchar(255) NULL,
-    [Pvp4_Proporcion2] nvarchar(255) NULL,
-    [Pvp4_Proporcion3] nvarchar(255) NULL,
-    [Pvp4_Proporcion4] nvarchar(255) NULL,
-    [Pvp4_Proporcion5] nvarchar(255) NULL,
-    [Pvp4_Proporcion6] nvarchar(255) NULL,
-    [Pvp4_Proporcion7] nvarchar(255) NULL,
-    [Pvp4_Proporcion8] nvarchar(255) NULL,
-    [Pvp4_Proporcion9] nvarchar(255) NULL,
-    [Pvp5_Proporcion2] nvarchar(255) NULL,
-    [Pvp5_Proporcion3] nvarchar(255) NULL,
-    [Pvp5_Proporcion4] nvarchar(255) NULL,
-    [Pvp5_Proporcion5] nvarchar(255) NULL,
-    [Pvp5_Proporcion6] nvarchar(255) NULL,
-    [Pvp5_Proporcion7] nvarchar(255) NULL,
-    [Pvp5_Proporcion8] nvarchar(255) NULL,
-    [Pvp5_Proporcion9] nvarchar(255) NULL,
-    [Precio_Base_Combinado1] nvarchar(255) NULL,
-    [Precio_Base_Combinado2] nvarchar(255) NULL,
-    [Precio_Base_Combinado3] nvarchar(255) NULL,
-    [Precio_Base_Combinado4] nvarchar(255) NULL,
-    [Precio_Base_Combinado5] nvarchar(255) NULL,
-    [Precio_Aux_Combinado1] nvarchar(255) NULL,
-    [Precio_Aux_Combinado2] nvarchar(255) NULL,
-    [Precio_Aux_Combinado3] nvarchar(255) NULL,
-    [Precio_Aux_Combinado4] nvarchar(255) NULL,
-    [Precio_Aux_Combinado5] nvarchar(255) NULL,
-    [Precio_Rebajas1] nvarchar(255) NULL,
-    [Precio_Rebajas2] nvarchar(255) NULL,
-    [Precio_Rebajas3] nvarchar(255) NULL,
-    [Dto_Rebajas1] nvarchar(255) NULL,
-    [Dto_Rebajas2] nvarchar(255) NULL,
-    [Dto_Rebajas3] nvarchar(255) NULL,
-    [Dto1] nvarchar(255) NULL,
-    [Dto2] nvarchar(255) NULL,
-    [Dto3] nvarchar(255) NULL,
-    [Dto4] nvarchar(255) NULL,
-    [Dto5] nvarchar(255) NULL,
+    [Pvp1] decimal(14, 5) NULL,
+    [Pvp2] decimal(14, 5) NULL,
+    [Pvp3] decimal(14, 5) NULL,
+    [Pvp4] decimal(14, 5) NULL,
+    [Pvp5] decimal(14, 5) NULL,
+    [Pvp1_Proporcion2] decimal(14, 5) NULL,
+    [Pvp1_Proporcion3] decimal(14, 5) NULL,
+    [Pvp1_Proporcion4] decimal(14, 5) NULL,
+    [Pvp1_Proporcion5] decimal(14, 5) NULL,
+    [Pvp1_Proporcion6] decimal(14, 5) NULL,
+    [Pvp1_Proporcion7] decimal(14, 5) NULL,
+    [Pvp1_Proporcion8] decimal(14, 5) NULL,
+    [Pvp1_Proporcion9] decimal(14, 5) NULL,
+    [Pvp2_Proporcion2] decimal(14, 5) NULL,
+    [Pvp2_Proporcion3] decimal(14, 5) NULL,
+    [Pvp2_Proporcion4] decimal(14, 5) NULL,
+    [Pvp2_Proporcion5] decimal(14, 5) NULL,
+    [Pvp2_Proporcion6] decimal(14, 5) NULL,
+    [Pvp2_Proporcion7] decimal(14, 5) NULL,
+    [Pvp2_Proporcion8] decimal(14, 5) NULL,
+    [Pvp2_Proporcion9] decimal(14, 5) NULL,
+    [Pvp3_Proporcion2] decimal(14, 5) NULL,
+    [Pvp3_Proporcion3] decimal(14, 5) NULL,
+    [Pvp3_Proporcion4] decimal(14, 5) NULL,
+    [Pvp3_Proporcion5] decimal(14, 5) NULL,
+    [Pvp3_Proporcion6] decimal(14, 5) NULL,
+    [Pvp3_Proporcion7] decimal(14, 5) NULL,
+    [Pvp3_Proporcion8] decimal(14, 5) NULL,
+    [Pvp3_Proporcion9] decimal(14, 5) NULL,
+    [Pvp4_Proporcion2] decimal(14, 5) NULL,
+    [Pvp4_Proporcion3] decimal(14, 5) NULL,
+    [Pvp4_Proporcion4] decimal(14, 5) NULL,
+    [Pvp4_Proporcion5] decimal(14, 5) NULL,
+    [Pvp4_Proporcion6] decimal(14, 5) NULL,
+    [Pvp4_Proporcion7] decimal(14, 5) NULL,
+    [Pvp4_Proporcion8] decimal(14, 5) NULL,
+    [Pvp4_Proporcion9] decimal(14, 5) NULL,
+    [Pvp5_Proporcion2] decimal(14, 5) NULL,
+    [Pvp5_Proporcion3] decimal(14, 5) NULL,
+    [Pvp5_Proporcion4] decimal(14, 5) NULL,
+    [Pvp5_Proporcion5] decimal(14, 5) NULL,
+    [Pvp5_Proporcion6] decimal(14, 5) NULL,
+    [Pvp5_Proporcion7] decimal(14, 5) NULL,
+    [Pvp5_Proporcion8] decimal(14, 5) NULL,
+    [Pvp5_Proporcion9] decimal(14, 5) NULL,
+    [Precio_Base_Combinado1] decimal(14, 5) NULL,
+    [Precio_Base_Combinado2] decimal(14, 5) NULL,
+    [Precio_Base_Combinado3] decimal(14, 5) NULL,
+    [Precio_Base_Combinado4] decimal(14, 5) NULL,
+    [Precio_Base_Combinado5] decimal(14, 5) NULL,
+    [Precio_Aux_Combinado1] decimal(14, 5) NULL,
+    [Precio_Aux_Combinado2] decimal(14, 5) NULL,
+    [Precio_Aux_Combinado3] decimal(14, 5) NULL,
+    [Precio_Aux_Combinado4] decimal(14, 5) NULL,
+    [Precio_Aux_Combinado5] decimal(14, 5) NULL,
+    [Precio_Rebajas1] decimal(14, 5) NULL,
+    [Precio_Rebajas2] decimal(14, 5) NULL,
+    [Precio_Rebajas3] decimal(14, 5) NULL,
+    [Dto_Rebajas1] decimal(14, 5) NULL,
+    [Dto_Rebajas2] decimal(14, 5) NULL,
+    [Dto_Rebajas3] decimal(14, 5) NULL,
+    [Dto1] decimal(5, 2) NULL,
+    [Dto2] decimal(5, 2) NULL,
+    [Dto3] decimal(5, 2) NULL,
+    [Dto4] decimal(5, 2) NULL,
+    [Dto5] decimal(5, 2) NULL,
     CONSTRAINT [PK_PreciosProgramados_Lineas] PRIMARY KEY ([Codigo], [Linea], [Perfil], [Tipo])
 )
 GO
@@ -6351,16 +6351,16 @@ CREATE TABLE [dbo].[PresupuestosTpv_Cabecera] (
 GO
 
 CREATE TABLE [dbo].[PresupuestosTpv_Lineas] (
-    [Numero] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [PLU] nvarchar(255) NULL,
+    [Numero] decimal(12, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [PLU] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
-    [Precio] nvarchar(255) NULL,
-    [Numero_Proporcion] nvarchar(255) NULL,
-    [Dto_Pct] nvarchar(255) NULL,
-    [Total_Linea] nvarchar(255) NULL,
-    [Empleado_Linea] nvarchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Precio] decimal(14, 5) NULL,
+    [Numero_Proporcion] decimal(1, 0) NULL,
+    [Dto_Pct] decimal(14, 2) NULL,
+    [Total_Linea] decimal(14, 5) NULL,
+    [Empleado_Linea] decimal(6, 0) NULL,
     CONSTRAINT [PK_PresupuestosTpv_Lineas] PRIMARY KEY ([Linea], [Numero])
 )
 GO
@@ -6480,7 +6480,7 @@ CREATE TABLE [dbo].[PresupuestosVenta_Lineas] (
 GO
 
 CREATE TABLE [dbo].[Proveedores] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(9, 0) NOT NULL,
     [Nombre] varchar(255) NULL,
     [Direccion] varchar(255) NULL,
     [Codigo_Postal] varchar(255) NULL,
@@ -6490,8 +6490,8 @@ CREATE TABLE [dbo].[Proveedores] (
     [Telefono] varchar(255) NULL,
     [Fax] varchar(255) NULL,
     [E_Mail] varchar(255) NULL,
-    [Dto_Factura] nvarchar(255) NULL,
-    [Forma_Pago] nvarchar(255) NULL,
+    [Dto_Factura] decimal(4, 2) NULL,
+    [Forma_Pago] decimal(2, 0) NULL,
     [Observaciones] varchar(255) NULL,
     [Recargo_Equivalencia] bit NULL,
     [Cuenta_PGC] varchar(255) NULL,
@@ -6524,11 +6524,11 @@ GO
 
 CREATE TABLE [dbo].[Puntos_HistoricoSDO] (
     [Fecha] datetime NULL,
-    [Terminal] nvarchar(255) NOT NULL,
-    [Nlinea] nvarchar(255) NOT NULL,
-    [Cod_Cliente] nvarchar(255) NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Nlinea] decimal(5, 0) NOT NULL,
+    [Cod_Cliente] decimal(6, 0) NOT NULL,
     [Nombre] varchar(255) NULL,
-    [Puntos] nvarchar(255) NULL,
+    [Puntos] decimal(10, 2) NULL,
     CONSTRAINT [PK_Puntos_HistoricoSDO] PRIMARY KEY ([Cod_Cliente], [Nlinea], [Terminal])
 )
 GO
@@ -6582,13 +6582,13 @@ CREATE TABLE [dbo].[RapportTEC] (
 GO
 
 CREATE TABLE [dbo].[RecargasMovil_Historico] (
-    [Terminal] nvarchar(255) NOT NULL,
-    [Movimiento] nvarchar(255) NOT NULL,
-    [Operacion] nvarchar(255) NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Movimiento] decimal(6, 0) NOT NULL,
+    [Operacion] decimal(1, 0) NULL,
     [Fecha] datetime NULL,
-    [Operador] nvarchar(255) NULL,
+    [Operador] decimal(3, 0) NULL,
     [Telefono] varchar(255) NULL,
-    [Importe] nvarchar(255) NULL,
+    [Importe] decimal(14, 5) NULL,
     [Referencia] varchar(255) NULL,
     [ReferenciaLocal] varchar(255) NULL,
     [ReferenciaLocalCliente] varchar(255) NULL,
@@ -6601,16 +6601,16 @@ GO
 
 CREATE TABLE [dbo].[Recommendations_Ig] (
     [PLUId] decimal(13, 0) NOT NULL,
-    [PLU1] int NULL,
-    [PLU2] int NULL,
-    [PLU3] int NULL,
-    [PLU4] int NULL,
-    [PLU5] int NULL,
-    [PLU6] int NULL,
-    [PLU7] int NULL,
-    [PLU8] int NULL,
-    [PLU9] int NULL,
-    [PLU10] int NULL,
+    [PLU1] decimal(13, 0) NULL,
+    [PLU2] decimal(13, 0) NULL,
+    [PLU3] decimal(13, 0) NULL,
+    [PLU4] decimal(13, 0) NULL,
+    [PLU5] decimal(13, 0) NULL,
+    [PLU6] decimal(13, 0) NULL,
+    [PLU7] decimal(13, 0) NULL,
+    [PLU8] decimal(13, 0) NULL,
+    [PLU9] decimal(13, 0) NULL,
+    [PLU10] decimal(13, 0) NULL,
     CONSTRAINT [PK_Recommendations_Ig] PRIMARY KEY ([PLUId])
 )
 GO
@@ -6678,7 +6678,7 @@ CREATE TABLE [dbo].[Regularizaciones_Sublineas_TyC] (
 GO
 
 CREATE TABLE [dbo].[Relaciones_Publicas] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(4, 0) NOT NULL,
     [Nombre] varchar(255) NULL,
     [Direccion] varchar(255) NULL,
     [Codigo_Postal] varchar(255) NULL,
@@ -6686,7 +6686,7 @@ CREATE TABLE [dbo].[Relaciones_Publicas] (
     [Telefono1] varchar(255) NULL,
     [Telefono2] varchar(255) NULL,
     [Nif] varchar(255) NULL,
-    [Comision] nvarchar(255) NULL,
+    [Comision] decimal(1, 0) NULL,
     [Observaciones] varchar(255) NULL,
     CONSTRAINT [PK_Relaciones_Publicas] PRIMARY KEY ([Codigo])
 )
@@ -6885,19 +6885,19 @@ CREATE TABLE [dbo].[ReservaArticulos_Cabecera] (
 GO
 
 CREATE TABLE [dbo].[ReservaArticulos_Lineas] (
-    [Numero] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [PLU] nvarchar(255) NULL,
+    [Numero] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [PLU] decimal(13, 0) NULL,
     [Descripcion] varchar(255) NULL,
-    [Unidades] nvarchar(255) NULL,
-    [Precio] nvarchar(255) NULL,
-    [Dto_Pct] nvarchar(255) NULL,
-    [Dto_Importe] nvarchar(255) NULL,
-    [Total_Linea] nvarchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Precio] decimal(14, 5) NULL,
+    [Dto_Pct] decimal(5, 2) NULL,
+    [Dto_Importe] decimal(14, 5) NULL,
+    [Total_Linea] decimal(14, 5) NULL,
     [TyC] bit NULL,
-    [TyCD1] nvarchar(255) NULL,
-    [TyCD2] nvarchar(255) NULL,
-    [TyCD3] nvarchar(255) NULL,
+    [TyCD1] decimal(5, 0) NULL,
+    [TyCD2] decimal(5, 0) NULL,
+    [TyCD3] decimal(5, 0) NULL,
     CONSTRAINT [PK_ReservaArticulos_Lineas] PRIMARY KEY ([Linea], [Numero])
 )
 GO
@@ -6912,7 +6912,7 @@ CREATE TABLE [dbo].[Reservas_Cabecera] (
     [Comensales] decimal(3, 0) NULL,
     [Salon] decimal(3, 0) NULL,
     [Notas] varchar(255) NULL,
-    [CodCliente] int NULL,
+    [CodCliente] decimal(6, 0) NULL,
     CONSTRAINT [PK_Reservas_Cabecera] PRIMARY KEY ([Codigo])
 )
 GO
@@ -7000,34 +7000,34 @@ GO
 
 CREATE TABLE [dbo].[ResumenVentas_Sublineas] (
     [Fecha] datetime NOT NULL,
-    [Terminal] nvarchar(255) NOT NULL,
-    [Cod_Articulo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Sublinea] nvarchar(255) NOT NULL,
-    [Tipo_Desglose_Sublinea] nvarchar(255) NULL,
-    [Cod_Articulo_Sublinea] nvarchar(255) NULL,
-    [Uds] nvarchar(255) NULL,
-    [Precio] nvarchar(255) NULL,
-    [Total] nvarchar(255) NULL,
-    [Almacen] nvarchar(255) NULL,
-    [Coste_PMC] nvarchar(255) NULL,
-    [Coste_UPC] nvarchar(255) NULL,
-    [Uds_Pendientes] nvarchar(255) NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Sublinea] decimal(5, 0) NOT NULL,
+    [Tipo_Desglose_Sublinea] decimal(1, 0) NULL,
+    [Cod_Articulo_Sublinea] decimal(13, 0) NULL,
+    [Uds] decimal(14, 5) NULL,
+    [Precio] decimal(14, 5) NULL,
+    [Total] decimal(14, 5) NULL,
+    [Almacen] decimal(6, 0) NULL,
+    [Coste_PMC] decimal(14, 5) NULL,
+    [Coste_UPC] decimal(14, 5) NULL,
+    [Uds_Pendientes] decimal(14, 5) NULL,
     CONSTRAINT [PK_ResumenVentas_Sublineas] PRIMARY KEY ([Cod_Articulo], [Fecha], [Linea], [Sublinea], [Terminal])
 )
 GO
 
 CREATE TABLE [dbo].[Salones] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(3, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,
-    [Mesa_Inicial] nvarchar(255) NULL,
-    [Mesa_Final] nvarchar(255) NULL,
-    [Pedir_Comensales] nvarchar(255) NULL,
-    [Recargo] nvarchar(255) NULL,
-    [Entrada_Por_Neveles] nvarchar(255) NULL,
-    [Visualizacion_Por_Niveles] nvarchar(255) NULL,
-    [Usar_Solo_Mesas_Rango] nvarchar(255) NULL,
-    [Obligatorio_EntrarComensales] nvarchar(255) NULL,
+    [Mesa_Inicial] decimal(3, 0) NULL,
+    [Mesa_Final] decimal(3, 0) NULL,
+    [Pedir_Comensales] decimal(1, 0) NULL,
+    [Recargo] decimal(4, 2) NULL,
+    [Entrada_Por_Neveles] bit NULL,
+    [Visualizacion_Por_Niveles] bit NULL,
+    [Usar_Solo_Mesas_Rango] bit NULL,
+    [Obligatorio_EntrarComensales] bit NULL,
     CONSTRAINT [PK_Salones] PRIMARY KEY ([Codigo])
 )
 GO
@@ -7066,16 +7066,16 @@ GO
 CREATE TABLE [dbo].[Series] (
     [Serie] varchar(255) NOT NULL,
     [Descripcion] varchar(255) NULL,
-    [Contador_Pedidos_Compra] nvarchar(255) NULL,
-    [Contador_Albaranes_Compras] nvarchar(255) NULL,
-    [Contador_Facturas_Compra] nvarchar(255) NULL,
-    [Contadores_Presupuestos_Venta] nvarchar(255) NULL,
-    [Contadores_Pedidos_Venta] nvarchar(255) NULL,
-    [Contadores_Albaranes_Venta] nvarchar(255) NULL,
-    [Contadores_Facturas_Venta] nvarchar(255) NULL,
+    [Contador_Pedidos_Compra] decimal(6, 0) NULL,
+    [Contador_Albaranes_Compras] decimal(6, 0) NULL,
+    [Contador_Facturas_Compra] decimal(6, 0) NULL,
+    [Contadores_Presupuestos_Venta] decimal(6, 0) NULL,
+    [Contadores_Pedidos_Venta] decimal(6, 0) NULL,
+    [Contadores_Albaranes_Venta] decimal(6, 0) NULL,
+    [Contadores_Facturas_Venta] decimal(6, 0) NULL,
     [Iva_Incluidor_Venta] bit NULL,
-    [Iva_Articulo_o_Iva_Cliente_Ventas] nvarchar(255) NULL,
-    [Num_Copias_Facturas_Ventas] nvarchar(255) NULL,
+    [Iva_Articulo_o_Iva_Cliente_Ventas] decimal(1, 0) NULL,
+    [Num_Copias_Facturas_Ventas] decimal(2, 0) NULL,
     [Disenyos_Presupuestos_Venta] varchar(255) NULL,
     [Disenyos_Pedidos_Venta] varchar(255) NULL,
     [Disenyos_Albaranes_Venta] varchar(255) NULL,
@@ -7103,28 +7103,28 @@ CREATE TABLE [dbo].[Series] (
     [Telefonos] varchar(255) NULL,
     [Disenyo_Albaranes_NOValorados_Venta] nvarchar(255) NULL,
     [Disenyo_Recibos] nvarchar(255) NULL,
-    [Contadores_Pedidos_Programados] nvarchar(255) NULL,
-    [Serie_Para_Fra_Rectificativas] nvarchar(255) NULL,
+    [Contadores_Pedidos_Programados] decimal(6, 0) NULL,
+    [Serie_Para_Fra_Rectificativas] bit NULL,
     [Disenyo_Albaranes_Compra] nvarchar(255) NULL,
     [Disenyos_Pedidos_Compra] nvarchar(255) NULL,
-    [Seleccionar_Disenyo_AlImprimir] nvarchar(255) NULL,
-    [Almacen_Venta] nvarchar(255) NULL,
-    [Almacen_Compra] nvarchar(255) NULL,
-    [Avisar_Cambio_Precio_Compra] nvarchar(255) NULL,
-    [Codigo_Iva] nvarchar(255) NULL,
-    [Serie_Bloqueada_Para_Presupuestos_Venta] nvarchar(255) NULL,
-    [Serie_Bloqueada_Para_Pedidos_Venta] nvarchar(255) NULL,
-    [Serie_Bloqueada_Para_Albaranes_Venta] nvarchar(255) NULL,
-    [Serie_Bloqueada_Para_Facturas_Venta] nvarchar(255) NULL,
+    [Seleccionar_Disenyo_AlImprimir] bit NULL,
+    [Almacen_Venta] decimal(6, 0) NULL,
+    [Almacen_Compra] decimal(6, 0) NULL,
+    [Avisar_Cambio_Precio_Compra] bit NULL,
+    [Codigo_Iva] decimal(2, 0) NULL,
+    [Serie_Bloqueada_Para_Presupuestos_Venta] bit NULL,
+    [Serie_Bloqueada_Para_Pedidos_Venta] bit NULL,
+    [Serie_Bloqueada_Para_Albaranes_Venta] bit NULL,
+    [Serie_Bloqueada_Para_Facturas_Venta] bit NULL,
     [Disenyo_RecibosSEPA] nvarchar(255) NULL,
     [Comentario_Repeticion_FacturasVenta] nvarchar(255) NULL,
-    [CodSignaturaDigital] nvarchar(255) NULL,
-    [Serie_Bloqueada_Para_Pedidos_Compras] nvarchar(255) NULL,
-    [Serie_Bloqueada_Para_Albaranes_Compras] nvarchar(255) NULL,
-    [Serie_Bloqueada_Para_Facturas_Compras] nvarchar(255) NULL,
-    [Serie_Inactiva] nvarchar(255) NULL,
+    [CodSignaturaDigital] decimal(3, 0) NULL,
+    [Serie_Bloqueada_Para_Pedidos_Compras] bit NULL,
+    [Serie_Bloqueada_Para_Albaranes_Compras] bit NULL,
+    [Serie_Bloqueada_Para_Facturas_Compras] bit NULL,
+    [Serie_Inactiva] bit NULL,
     [VendedorNIF] nvarchar(255) NULL,
-    [Vencimientos_PorFechaFra_FechaOperacion] nvarchar(255) NULL,
+    [Vencimientos_PorFechaFra_FechaOperacion] decimal(1, 0) NULL,
     CONSTRAINT [PK_Series] PRIMARY KEY ([Serie])
 )
 GO
@@ -7173,7 +7173,7 @@ CREATE TABLE [dbo].[SeriesTpv_IvasPGC] (
 GO
 
 CREATE TABLE [dbo].[SignaturaDigital] (
-    [Codigo] nvarchar(255) NOT NULL,
+    [Codigo] decimal(3, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,
     [IdCertificado] nvarchar(255) NULL,
     [RutaImagen] varchar(255) NULL,
@@ -7247,13 +7247,13 @@ CREATE TABLE [dbo].[StockInicial_Lineas] (
 GO
 
 CREATE TABLE [dbo].[StockInicial_Sublineas_TyC] (
-    [Almacen] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Cod_Articulo] nvarchar(255) NOT NULL,
-    [D1] nvarchar(255) NOT NULL,
-    [D2] nvarchar(255) NOT NULL,
-    [D3] nvarchar(255) NOT NULL,
-    [Uds] nvarchar(255) NULL,
+    [Almacen] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NOT NULL,
+    [D1] decimal(5, 0) NOT NULL,
+    [D2] decimal(5, 0) NOT NULL,
+    [D3] decimal(5, 0) NOT NULL,
+    [Uds] decimal(14, 5) NULL,
     CONSTRAINT [PK_StockInicial_Sublineas_TyC] PRIMARY KEY ([Almacen], [Cod_Articulo], [D1], [D2], [D3], [Linea])
 )
 GO
@@ -7382,32 +7382,32 @@ CREATE TABLE [dbo].[SubLineasAlbaran] (
 GO
 
 CREATE TABLE [dbo].[TarjetasPrepago] (
-    [Tipo] nvarchar(255) NOT NULL,
-    [Numero] nvarchar(255) NOT NULL,
-    [Estado] nvarchar(255) NULL,
-    [Total_Cargas] nvarchar(255) NULL,
-    [Total_Ventas] nvarchar(255) NULL,
-    [Saldo] nvarchar(255) NULL,
+    [Tipo] decimal(1, 0) NOT NULL,
+    [Numero] decimal(6, 0) NOT NULL,
+    [Estado] decimal(1, 0) NULL,
+    [Total_Cargas] decimal(14, 5) NULL,
+    [Total_Ventas] decimal(14, 5) NULL,
+    [Saldo] decimal(14, 5) NULL,
     [Fecha_CaducidadTarjetaAnonima] datetime NULL,
     CONSTRAINT [PK_TarjetasPrepago] PRIMARY KEY ([Numero], [Tipo])
 )
 GO
 
 CREATE TABLE [dbo].[TarjetasPrepago_Movimientos] (
-    [Tipo] nvarchar(255) NULL,
-    [Numero] nvarchar(255) NULL,
-    [Linea] nvarchar(255) NULL,
-    [Fecha] nvarchar(255) NULL,
-    [Terminal] nvarchar(255) NULL,
-    [Codigo_Movimiento] nvarchar(255) NULL,
+    [Tipo] decimal(1, 0) NULL,
+    [Numero] decimal(6, 0) NULL,
+    [Linea] decimal(5, 0) NULL,
+    [Fecha] datetime NULL,
+    [Terminal] decimal(5, 0) NULL,
+    [Codigo_Movimiento] decimal(3, 0) NULL,
     [Descripcion] nvarchar(255) NULL,
     [Serie_Documento] nvarchar(255) NULL,
-    [Tipo_Documento] nvarchar(255) NULL,
-    [Numero_Documento] nvarchar(255) NULL,
-    [Terminal_Documento] nvarchar(255) NULL,
-    [Fecha_Documento] nvarchar(255) NULL,
-    [Importe_Entrada] nvarchar(255) NULL,
-    [Importe_Salida] nvarchar(255) NULL
+    [Tipo_Documento] decimal(1, 0) NULL,
+    [Numero_Documento] decimal(6, 0) NULL,
+    [Terminal_Documento] decimal(5, 0) NULL,
+    [Fecha_Documento] datetime NULL,
+    [Importe_Entrada] decimal(14, 5) NULL,
+    [Importe_Salida] decimal(14, 5) NULL
 )
 GO
 
@@ -7650,21 +7650,21 @@ CREATE TABLE [dbo].[Terminales] (
 GO
 
 CREATE TABLE [dbo].[Terminales_HoraFeliz] (
-    [Codigo] nvarchar(255) NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(1, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,
     [Tramo1_Hora1] datetime NULL,
     [Tramo1_Hora2] datetime NULL,
-    [Tipo_Precio1] nvarchar(255) NULL,
+    [Tipo_Precio1] decimal(1, 0) NULL,
     [Tramo2_Hora1] datetime NULL,
     [Tramo2_Hora2] datetime NULL,
-    [Tipo_Precio2] nvarchar(255) NULL,
+    [Tipo_Precio2] decimal(1, 0) NULL,
     [Tramo3_Hora1] datetime NULL,
     [Tramo3_Hora2] datetime NULL,
-    [Tipo_Precio3] nvarchar(255) NULL,
+    [Tipo_Precio3] decimal(1, 0) NULL,
     [Tramo4_Hora1] datetime NULL,
     [Tramo4_Hora2] datetime NULL,
-    [Tipo_Precio4] nvarchar(255) NULL,
+    [Tipo_Precio4] decimal(1, 0) NULL,
     CONSTRAINT [PK_Terminales_HoraFeliz] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
@@ -8457,14 +8457,14 @@ GO
 
 CREATE TABLE [dbo].[TraspasoAlmacenes_Sublineas_TyC] (
     [Fecha] datetime NOT NULL,
-    [Linea] nvarchar(255) NOT NULL,
-    [Cod_Articulo] nvarchar(255) NOT NULL,
-    [D1] nvarchar(255) NOT NULL,
-    [D2] nvarchar(255) NOT NULL,
-    [D3] nvarchar(255) NOT NULL,
-    [Uds] nvarchar(255) NULL,
-    [Alma_Entrada] nvarchar(255) NULL,
-    [Alma_Salida] nvarchar(255) NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NOT NULL,
+    [D1] decimal(5, 0) NOT NULL,
+    [D2] decimal(5, 0) NOT NULL,
+    [D3] decimal(5, 0) NOT NULL,
+    [Uds] decimal(14, 5) NULL,
+    [Alma_Entrada] decimal(6, 0) NULL,
+    [Alma_Salida] decimal(6, 0) NULL,
     [Fecha_Trasp_Comunicaciones] datetime NULL,
     [Trasp_Comunicaciones] bit NULL,
     CONSTRAINT [PK_TraspasoAlmacenes_Sublineas_TyC] PRIMARY KEY ([Cod_Articulo], [D1], [D2], [D3], [Fecha], [Linea])
