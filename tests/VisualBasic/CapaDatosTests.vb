@@ -53,4 +53,33 @@ Public Class CapaDatosTests
         otra.ItemArray = fila.ItemArray
         Assert.Throws(Of ConstraintException)(Sub() dt.AddCaja_DesgloseMonedaRow(otra))
     End Sub
+
+    ' Needs the SQL Server stand-in on 127.0.0.1,1433 (the default connection string), as CI starts it.
+    <Fact>
+    Public Sub ElAdaptadorLlenaSuTablaYGuardaAltaCambioYBaja()
+        Dim adaptador As New DsCamarerosTableAdapters.Camareros_ExtrasControlPresenciaTableAdapter()
+        Dim tabla As New DsCamareros.Camareros_ExtrasControlPresenciaDataTable()
+        adaptador.Fill(tabla)
+        Dim linea As Decimal = 1D + tabla.Where(Function(f) f.Camarero = 4711D).Select(Function(f) f.Linea).DefaultIfEmpty(0D).Max()
+        Dim fecha As Date = New Date(2024, 5, 1)
+
+        Dim fila = tabla.AddCamareros_ExtrasControlPresenciaRow(4711D, linea, fecha, 7.25D, 12D, "extra")
+        Assert.Equal(1, adaptador.Update(tabla))
+        Dim leida = adaptador.GetData().FindByCamareroLinea(4711D, linea)
+        Assert.Equal(fecha, leida.Fecha)
+        Assert.Equal(7.25D, leida.Horas)
+        Assert.Equal(12D, leida("CampoNumerico"))
+        Assert.Equal("extra", leida.CampoString)
+
+        fila.Horas = 8.5D
+        fila.CampoString = "cambio"
+        Assert.Equal(1, adaptador.Update(tabla))
+        leida = adaptador.GetData().FindByCamareroLinea(4711D, linea)
+        Assert.Equal(8.5D, leida.Horas)
+        Assert.Equal("cambio", leida.CampoString)
+
+        fila.Delete()
+        Assert.Equal(1, adaptador.Update(tabla))
+        Assert.Null(adaptador.GetData().FindByCamareroLinea(4711D, linea))
+    End Sub
 End Class
