@@ -31,16 +31,6 @@ namespace BrariZo
         DP_High = 8
     }
 
-    [Guid("DCDCF60F-089D-4A8F-A1FD-BE4E6A634D43")]
-    public enum ElneNorProperty
-    {
-        DisplayType = 1,
-        PayDecimal = 2,
-        UpdateCounters = 4,
-        RejectBrokenCents = 8,
-        ManualFill = 0x10
-    }
-
     [Guid("ECC351EA-8B79-4055-BFEE-905AB6C3B06B")]
     public enum LC_Devices
     {

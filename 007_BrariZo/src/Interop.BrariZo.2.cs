@@ -5,7 +5,7 @@ namespace BrariZo
 
 	[ComSourceInterfaces("BrariZo.__ElneNor\0\0"), ClassInterface((short) 0), Guid("F543B968-A294-4D2B-9EAA-D7F20ABD0FB3"), TypeLibType((short) 2)]
 	[ComImport]
-	public class ElneNorClass : _ElneNor, ElneNor, __ElneNor_Event
+	public partial class ElneNorClass : _ElneNor, ElneNor, __ElneNor_Event
 	{
 		[MethodImpl(MethodImplOptions.InternalCall), DispId(0x600301FB)]
 		public virtual extern byte AbortTimer();
