@@ -495,7 +495,7 @@ Public Class HAL_CashKeeper
         mEventoDisabled = True
     End Sub
 
-    Private Sub CK_Error1(ByRef Code As Integer, ByRef Description As String, ByRef State As Byte) Handles CK.Error1
+    Private Sub CK_Error1(ByRef Code As Integer, ByRef Description As String, ByRef State As Byte) Handles CK.[Error]
         'Hay un error.. MOsTRARSELO AL USUARIO ?
     End Sub
 
@@ -519,16 +519,16 @@ Public Class HAL_CashKeeper
         'Ha cambiado de un estado a otro completamente
     End Sub
 
-    Private Sub CK_ValueIN(ByRef CurrentValue As Integer, ByRef Target As Integer, ByRef Operation As Byte) Handles CK.ValueIN
+    Private Sub CK_ValueIN(ByRef CurrentValue As Integer, ByRef Target As Integer, ByRef Operation As Byte) Handles CK.ValueIN_Event
         'Va entrando dinero
         zLanzarHayEntradaDinero(Me.ConjuntoDinero.IntegerToDecimal(CurrentValue))
     End Sub
 
-    Private Sub CK_ValueOUT(ByRef CurrentValue As Integer, ByRef Target As Integer, ByRef Operation As Byte) Handles CK.ValueOUT
+    Private Sub CK_ValueOUT(ByRef CurrentValue As Integer, ByRef Target As Integer, ByRef Operation As Byte) Handles CK.ValueOUT_Event
         'Progreso de pago
     End Sub
 
-    Private Sub CK_ValueToCashBox(ByRef CurrentValue As Integer, ByRef Target As Integer, ByRef Operation As Byte) Handles CK.ValueToCashBox
+    Private Sub CK_ValueToCashBox(ByRef CurrentValue As Integer, ByRef Target As Integer, ByRef Operation As Byte) Handles CK.ValueToCashBox_Event
         'Va pasando dinero al stacker
     End Sub
 

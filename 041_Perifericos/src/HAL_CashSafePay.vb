@@ -16,7 +16,7 @@ Public Class HAL_CashSafePay
     '
     '****************************************************************************************************
 
-    Private SP As com.gunnebo.safepay.pos.SafePaySP
+    Private SP As Global.com.gunnebo.safepay.pos.SafePaySP
     Private Servidor As String
     Private Puerto As Integer
     Private VersionDriver As String
@@ -80,7 +80,7 @@ Public Class HAL_CashSafePay
 
     Private Function ConstructorInterno(ByVal drCajonAutomatico As DataRow, ByVal DrMonedas As DataRow()) As String
         Try
-            SP = New com.gunnebo.safepay.pos.SafePaySP
+            SP = New Global.com.gunnebo.safepay.pos.SafePaySP
 
             If SP Is Nothing Then Return Traducs.Traduc(17503) '"Error inicializando DLL Gunnebo&SafePay"
         Catch ex As Exception
