@@ -1,5 +1,5 @@
 // Declarations this type library's files lack, written from what they and their callers use:
-// the co-class interface ElneNor, the event interface __ElneNor_Event whose add_/remove_ pairs the
+// the co-class interface ElneNor (with the error properties), the event interface __ElneNor_Event whose add_/remove_ pairs the
 // event provider implements, and the event delegates not among the files. The cash device behind
 // the library can't be had here; nothing of it runs.
 namespace BrariZo
@@ -36,10 +36,15 @@ namespace BrariZo
     [ComImport, Guid("F543B968-A294-4D2B-9EAA-D7F20ABD0FB3"), CoClass(typeof(ElneNorClass))]
     public interface ElneNor : _ElneNor, __ElneNor_Event
     {
+        // The error properties _ElneNor's file lacks (as in ElneNor___v2).
+        byte ErrorCode { [DispId(0x680301ee)] get; }
+        string ErrorDescription { [DispId(0x680301ed)] [return: MarshalAs(UnmanagedType.BStr)] get; }
     }
 
     public partial class ElneNorClass
     {
+        public virtual extern byte ErrorCode { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall), DispId(0x680301ee)] get; }
+        public virtual extern string ErrorDescription { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall), DispId(0x680301ed)] [return: MarshalAs(UnmanagedType.BStr)] get; }
         public virtual extern event __ElneNor_ErrorEventHandler Error;
         public virtual extern event __ElneNor_WarningEventHandler Warning;
         public virtual extern event __ElneNor_DisabledEventHandler Disabled;

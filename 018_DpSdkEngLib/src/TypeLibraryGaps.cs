@@ -1,5 +1,6 @@
 // Declarations this type library's files lack, written from what they and their callers
-// (041_Perifericos) name: the result and option enumerations and the co-class interfaces.
+// (041_Perifericos) name: the result and option enumerations, the co-class interfaces, and the
+// device list and feature extractor classes.
 // Member values are in the callers' order; the fingerprint reader behind the library is a device
 // that can't be had here, and nothing of it runs.
 namespace DpSdkEngLib
@@ -83,14 +84,39 @@ namespace DpSdkEngLib
     {
     }
 
-    [ComImport, Guid("DE38EC80-24E3-11D3-8B95-00104BB056F7")]
+    [ComImport, Guid("DE38EC80-24E3-11D3-8B95-00104BB056F7"), CoClass(typeof(FPDevicesClass))]
     public interface FPDevices : IFPDevices
+    {
+        int Count { [DispId(1)] get; }
+        [DispId(0)]
+        [return: MarshalAs(UnmanagedType.IDispatch)]
+        object Item([In] int index);
+    }
+
+    [ComImport, Guid("B2E3D7A2-349D-11D3-8B4E-0090270750C4"), CoClass(typeof(FPFtrExClass))]
+    public interface FPFtrEx : IFPFtrEx
     {
     }
 
-    [ComImport, Guid("B2E3D7A2-349D-11D3-8B4E-0090270750C4")]
-    public interface FPFtrEx : IFPFtrEx
+    // The readers attached to this machine. The library's own co-class finds them through its
+    // COM server, which is not here: the list holds none, and the caller reports "no reader".
+    public class FPDevicesClass : FPDevices
     {
+        readonly System.Collections.Generic.List<FPDevice> devices = new System.Collections.Generic.List<FPDevice>();
+        public virtual int Count => devices.Count;
+        // Numbered from 1, as the caller reads it.
+        public virtual object Item(int index) => devices[index - 1];
+        public virtual object Device(string serNum) => null; // no reader of that number here
+        public virtual System.Collections.IEnumerator GetEnumerator() => devices.GetEnumerator();
+    }
+
+    // Feature extraction is done by the library's engine, which is not on this machine.
+    public class FPFtrExClass : FPFtrEx
+    {
+        static System.NotSupportedException NoEngine() => new System.NotSupportedException("DigitalPersona engine not installed");
+        public virtual AIErrors SetHost(string vHost) => throw NoEngine();
+        public virtual AIErrors Process(object pSample, AITemplateTypes TemplType, out object ppTemplate, out AISampleQuality pQuality) => throw NoEngine();
+        public virtual AIErrors SetNonce(object Nonce) => throw NoEngine();
     }
 
 }

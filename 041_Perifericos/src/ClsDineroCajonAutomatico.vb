@@ -47,7 +47,7 @@ Public Class ClsDineroCajonAutomatico
 
 
     '-- Crea un duplicado de la clase con el nuevo arqueo.
-    Public Function DameDuplicadoParaProceso(xTotalUds As Integer) As ClsDineroCajonAutomatico
+    Public Function DameDuplicadoParaProceso(Optional xTotalUds As Integer = 0) As ClsDineroCajonAutomatico
         Dim m As ClsDineroCajonAutomatico
 
         'Añado campos asociados a la clase

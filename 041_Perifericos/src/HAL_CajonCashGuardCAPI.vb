@@ -9,7 +9,7 @@ Public Class HAL_CajonCashGuardCAPI : Inherits HAL_CajonAutomatico
    Dim Puerto As Integer
 
    ''' <summary>
-   ''' Holds the amount from the latest CG_ACCEPTOR_NEWAMOUNT status, in the device's integer units.
+   ''' Holds the amount inserted as the latest status event that changed it reported, in the device's integer units.
    ''' EntradaDineroFinalizar reads it as the amount inserted.
    ''' </summary>
    Dim mEventoDineroEntrado As Integer
@@ -89,7 +89,7 @@ Public Class HAL_CajonCashGuardCAPI : Inherits HAL_CajonAutomatico
 
 
    Private Sub mCajonAutomatico_EventoStatus(amount As Integer, [status] As CashGuardCAPI_BDP.CG_STATUS, mode As CashGuardCAPI_BDP.CG_MODE) Handles mCajonAutomatico.EventoStatus
-      If [status] = CashGuardCAPI_BDP.CG_STATUS.CG_ACCEPTOR_NEWAMOUNT Then
+      If amount <> mEventoDineroEntrado Then
          mEventoDineroEntrado = amount
          ' Amounts reported outside an admission are stored but not raised, and a zero amount is
          ' never raised.

@@ -91,7 +91,7 @@ Public Class HAL_ImpresoraBMP_Dibal
         Dim BorrarAlFinal As Boolean
         ' An existing PC scale object is shared, so it is not disposed here. Otherwise a connector
         ' is opened for this one print and disposed afterwards.
-        If HAL_Balanza.TipoDeBalanzaPC <> Perifericos.HAL_Balanza.eTipoBalanza.NoBalanza Then
+        If HAL_Balanza.TipoDeBalanzaPC <> Perifericos.HAL_Balanza.TipoBalanzaPC.Ninguno Then
             BorrarAlFinal = True
             objBalanza = HAL_Balanza.ObjetoBalanzaPC
         Else

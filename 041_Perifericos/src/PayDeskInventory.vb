@@ -41,10 +41,10 @@ Public Class PayDeskInventory
         ' old value.
         Me.InicializVariablesParse()
 
-        For Each miembro As String In BdpUtils.JSON_IterarMiembros(JTR, False)
+        For Each miembro As String In RenverelUtils.JSON_IterarMiembros(JTR, False)
             Select Case miembro
                 Case "currency"
-                    Me.currency = BdpUtils.JSON_GetValueInteger(JTR)
+                    Me.currency = RenverelUtils.JSON_GetValueInteger(JTR)
                 Case "denominations"
                     Me.denominations.SincronizarDenominacionValorConJSON(JTR)
             End Select

@@ -28,18 +28,18 @@ Public Class PayDeskRecovery
         ' status, not the previous transaction's values.
         Me.Inicializa()
 
-        For Each miembro As String In BdpUtils.JSON_IterarMiembros(JTR, False)
+        For Each miembro As String In RenverelUtils.JSON_IterarMiembros(JTR, False)
             Select Case miembro
                 Case "id"
-                    Me.id = BdpUtils.JSON_GetValueInteger(JTR)
+                    Me.id = RenverelUtils.JSON_GetValueInteger(JTR)
                 Case "amount_cash_dispense"
-                    Me.amount_cash_dispense = BdpUtils.JSON_GetValueInteger(JTR)
+                    Me.amount_cash_dispense = RenverelUtils.JSON_GetValueInteger(JTR)
                 Case "amount_total"
-                    Me.amount_total = BdpUtils.JSON_GetValueInteger(JTR)
+                    Me.amount_total = RenverelUtils.JSON_GetValueInteger(JTR)
                 Case "curr_code"
-                    Me.curr_code = BdpUtils.JSON_GetValueInteger(JTR)
+                    Me.curr_code = RenverelUtils.JSON_GetValueInteger(JTR)
                 Case "status"
-                    Me.status = BdpUtils.JSON_GetValueString(JTR)
+                    Me.status = RenverelUtils.JSON_GetValueString(JTR)
                 Case Else
                     ' An unexpected member only sounds a beep; the loop goes on with the next
                     ' member.

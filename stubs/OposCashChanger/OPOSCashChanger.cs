@@ -114,4 +114,10 @@ namespace OposCashChanger_1_10_Lib
             return Result(OPOS_SUCCESS);
         }
     }
+
+    /// <summary>The creatable class of the control, as the HAL makes it (New OPOSCashChangerClass).</summary>
+    public class OPOSCashChangerClass : OPOSCashChanger
+    {
+        public OPOSCashChangerClass(IDictionary<int, int> holding = null) : base(holding) { }
+    }
 }
