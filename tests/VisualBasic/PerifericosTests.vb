@@ -1,0 +1,198 @@
+Imports System.Data
+Imports System.IO
+Imports System.Linq
+Imports System.Text
+Imports System.Threading
+Imports Microsoft.PointOfService
+Imports Perifericos
+Imports Xunit
+
+''' <summary>
+''' The jobs the hardware layer gives the point of sale, through its own selectors and classes:
+''' devices are the POS for .NET stand-ins (stubs/PointOfService) registered with its explorer, and
+''' a scale behind its ScaleConnector program talked to over a loopback socket.
+''' </summary>
+Public Class PerifericosTests
+
+    Private Shared Function FilaDispositivo(tipo As PosForNet.TipoDispositivo, identificador As String, ParamArray columnas() As String) As DataRow
+        Dim t As New DataTable("Impresoras")
+        t.Columns.Add("PFN_Tipo", GetType(Integer))
+        t.Columns.Add("PFN_Identificador", GetType(String))
+        For Each c In columnas
+            t.Columns.Add(c, GetType(String))
+        Next
+        Dim r = t.NewRow()
+        r("PFN_Tipo") = CInt(tipo)
+        r("PFN_Identificador") = identificador
+        For Each c In columnas
+            r(c) = ""
+        Next
+        t.Rows.Add(r)
+        Return r
+    End Function
+
+    <Fact>
+    Public Sub UnTicketLlegaALaImpresoraTalCual()
+        Dim impresora As New PosPrinter()
+        PosExplorer.Register("PRUEBA TICKETS", Function() impresora)
+        Try
+            Dim fila = FilaDispositivo(PosForNet.TipoDispositivo.Impresora, "PRUEBA TICKETS", "Asignacion", "Ancho_Caracteres")
+            fila("Ancho_Caracteres") = "32"
+
+            Dim ticket As New StringBuilderImpresion()
+            ticket.AppendCaracterControl(Chr(27) & "@")
+            ticket.AppendTexto("TICKET 0001")
+            ticket.AppendLine()
+            ticket.AppendTexto("PAN            1,20")
+            ticket.AppendLine()
+
+            Dim resultado = HAL_SelectorPrnMatrix.Imprimir(fila, ticket, New IdenticadorDispositivo(), False)
+
+            Assert.Equal(0, resultado)
+            Dim esperado = Encoding.ASCII.GetBytes(Chr(27) & "@TICKET 0001" & Environment.NewLine & "PAN            1,20" & Environment.NewLine)
+            Assert.Equal(esperado, impresora.Received)
+        Finally
+            PosExplorer.Unregister("PRUEBA TICKETS")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LaBalanzaDibalPesaElArticuloPorTcp()
+        ' The scale behind ScaleConnector: answers each '#'-framed command on a loopback socket.
+        ' Weight 1.250 kg, stable, no tare; amount 3.000.
+        Dim respuestas As New Dictionary(Of String, String) From {
+            {"SU", "1#kg#"}, {"SC", "1#" & zMetrologia.Moneda & "#"}, {"SD", "1#2#"},
+            {"WG", "1#1250#"}, {"WD", "1#1250#1#0#"}, {"IG", "1#3000#"}}
+        Dim recibidos As New List(Of String)
+        Dim servidor As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        servidor.Start()
+        Dim puerto = CType(servidor.LocalEndpoint, Net.IPEndPoint).Port
+        Dim balanza As New Thread(
+            Sub()
+                Using cliente = servidor.AcceptTcpClient(), flujo = cliente.GetStream()
+                    flujo.ReadTimeout = 10000
+                    Dim buf(4095) As Byte
+                    Do
+                        Dim n = flujo.Read(buf, 0, buf.Length)
+                        If n <= 0 Then Exit Do
+                        Dim orden = Encoding.UTF8.GetString(buf, 0, n)
+                        SyncLock recibidos
+                            recibidos.Add(orden)
+                        End SyncLock
+                        Dim campos = orden.Split({"#"c}, StringSplitOptions.RemoveEmptyEntries)
+                        Dim respuesta As String = Nothing
+                        If Not respuestas.TryGetValue(campos(0), respuesta) Then respuesta = "1#0#"
+                        Dim salida = Encoding.UTF8.GetBytes(respuesta)
+                        flujo.Write(salida, 0, salida.Length)
+                    Loop
+                End Using
+            End Sub) With {.IsBackground = True}
+        balanza.Start()
+
+        ' ScaleConnector itself: a program of that name found at the configured path and started.
+        Dim dir = Path.Combine(Path.GetTempPath(), "dibal" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(dir)
+        Dim conector = Path.Combine(dir, "ScaleConnector")
+        File.WriteAllText(conector, "#!/bin/sh" & vbLf & "sleep 10" & vbLf)
+        Process.Start("chmod", "+x " & conector).WaitForExit()
+        Try
+            Dim t As New DataTable("Balanzas")
+            For Each c In {"Tipo_Balanza_Enlazada", "Puerto_Epelsa", "Ruta_Ipesa", "AvisarPeso1kg"}
+                t.Columns.Add(c, GetType(String))
+            Next
+            Dim fila = t.Rows.Add("6", "", $"{conector};127.0.0.1;{puerto}", "False")
+
+            Using escala = HAL_SelectorBalanza.DameBalanza(True, fila)
+                Assert.IsType(Of HAL_BalanzaDibalScaleConnector)(escala)
+                Dim peso As Decimal = 1, tara As Decimal, taraPrefijada As Boolean, importe As Decimal, hePesado As Boolean
+                Dim ok = escala.VenderPLU(1, True, "PAN", 2.4D, False, peso, tara, taraPrefijada, importe, hePesado, False)
+
+                Assert.True(ok)
+                Assert.True(hePesado)
+                Assert.Equal(1.25D, peso)
+                Assert.Equal(0D, tara)
+                Assert.Equal(3D, importe)
+                SyncLock recibidos
+                    Assert.Contains("#IS#W#2400#0#0#PAN#", recibidos)
+                End SyncLock
+            End Using
+        Finally
+            servidor.Stop()
+            Try
+                Directory.Delete(dir, True)
+            Catch
+            End Try
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ElCajonAutomaticoCobraYDevuelveElCambio()
+        ' Cents: coins 0.10 to 2.00, notes 5, 10, 20 (no 20 € note in it yet).
+        Dim maquina As New CashChanger({
+            New CashCount(CashCountType.Coin, 10, 20), New CashCount(CashCountType.Coin, 20, 20),
+            New CashCount(CashCountType.Coin, 50, 20), New CashCount(CashCountType.Coin, 100, 20),
+            New CashCount(CashCountType.Coin, 200, 20), New CashCount(CashCountType.Bill, 500, 5),
+            New CashCount(CashCountType.Bill, 1000, 5), New CashCount(CashCountType.Bill, 2000, 0)})
+        Dim cajon As New HAL_CajonAutomaticoPosForNet(2, Nothing, Nothing, maquina)
+        Assert.True(cajon.Activo, cajon.ErrorCreacionDispositivo)
+
+        ' The customer puts a 20 € note in once the machine is taking cash.
+        Dim cliente As New Thread(
+            Sub()
+                Dim limite = Date.Now.AddSeconds(5)
+                While maquina.DepositStatus <> CInt(CashDepositStatus.Start) AndAlso Date.Now < limite
+                    Thread.Sleep(10)
+                End While
+                Try
+                    maquina.Insert(2000)
+                Catch
+                    cajon.CobroAutomaticoCancelar()
+                End Try
+            End Sub) With {.IsBackground = True}
+        cliente.Start()
+
+        Dim entrado, cambio As Decimal, cancelado As Boolean
+        Dim errorCobro = cajon.CobroAutomatico(12.4D, entrado, cambio, cancelado)
+
+        Assert.Equal("", errorCobro)
+        Assert.False(cancelado)
+        Assert.Equal(20D, entrado)
+        Assert.Equal(7.6D, cambio)
+
+        Dim pagado, restante, quebranto, anyadidos As Decimal
+        Dim errorPago = cajon.PagoDirectoControlado(cambio, pagado, restante, quebranto, anyadidos,
+                                                    mOrigen:=HAL_CajonAutomatico.OrigenTransaccion.CambioDelCobroEfectivo)
+
+        Assert.Equal("", errorPago)
+        Assert.Equal(7.6D, pagado)
+        Assert.Equal(0D, restante)
+        Assert.Equal({"500x1", "200x1", "50x1", "10x1"},
+                     maquina.Dispensed.Select(Function(c) $"{c.NominalValue}x{c.Count}").ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub ElVisorDelClienteMuestraElArticuloYElSubtotal()
+        Dim visor As New LineDisplay(2, 20)
+        PosExplorer.Register("PRUEBA VISOR", Function() visor)
+        Try
+            Dim fila = FilaDispositivo(PosForNet.TipoDispositivo.Display, "PRUEBA VISOR",
+                "Asignacion", "Caracteres_Display", "Activar_Display", "Inicializar_Impresora", "Secuencia_Inicio1",
+                "Secuencia_Inicio2", "Tipo_Letra_Inicial", "Activar_Color_Rojo", "Cancelar_Color_rojo", "Activar_Negrita",
+                "Cancelar_Negrita", "Activar_Letra_Alta", "Cancelar_Letra_Alta", "Activar_Expandida", "Cancelar_Expandida",
+                "Impresion_Logo", "Apertura_Cajon", "Corte_Papel", "Activar_SlipPrinter", "Cancelar_SlipPrinter",
+                "Liberacion_Papel", "Esp_Cinta_Control", "Cancelar_Display", "Borrar_Display", "Activar_Papel",
+                "Salto_Lineas", "Expulsion_Papel_Slip")
+            fila("Caracteres_Display") = "20"
+
+            Dim display = HAL_SelectorDisplay.DameDisplay(fila)
+            display.EstablecerLiterales("SUBTOTAL", "CAMBIO")
+            display.Articulo("PAN", "1,20", "3,50", False, False)
+
+            Assert.IsType(Of HAL_DisplayPosForNet)(display)
+            Assert.Equal({"PAN             1,20", "SUBTOTAL        3,50"}, visor.Text)
+        Finally
+            PosExplorer.Unregister("PRUEBA VISOR")
+        End Try
+    End Sub
+
+End Class
