@@ -9,7 +9,7 @@ Public Class HAL_CajonCashGuardCAPI : Inherits HAL_CajonAutomatico
    Dim Puerto As Integer
 
    ''' <summary>
-   ''' Holds the amount inserted as the latest status event that changed it reported, in the device's integer units.
+   ''' Holds the inserted amount from the latest status event that reported a new amount, in the device's integer units.
    ''' EntradaDineroFinalizar reads it as the amount inserted.
    ''' </summary>
    Dim mEventoDineroEntrado As Integer
