@@ -12,7 +12,7 @@ Public Class BdpSocketCertificates
     ''' <summary>
     ''' Comprueba si un certificado esta instalado correctamente.
     ''' </summary>
-    Public Shared Function ComprobarCertificado(ByVal Config As BdpSocketConfigServer) As String
+    Public Shared Function ComprobarCertificado(ByVal Config As RenverelSocketConfigServer) As String
         Dim Certificado As X509Certificate2
         Try
             Certificado = New X509Certificate2(Config.CertificatePath, Config.CertificatePassword, X509KeyStorageFlags.MachineKeySet Or X509KeyStorageFlags.Exportable Or X509KeyStorageFlags.PersistKeySet)
@@ -67,7 +67,7 @@ Public Class BdpSocketCertificates
     End Function
 
 
-    Public Shared Function AsociarCertificadoSSL_ToPort(ByVal Config As BdpSocketConfigServer, ByRef sStoreName As String, ByRef CertHash As String) As String
+    Public Shared Function AsociarCertificadoSSL_ToPort(ByVal Config As RenverelSocketConfigServer, ByRef sStoreName As String, ByRef CertHash As String) As String
         Dim sError As String
         sStoreName = "AuthRoot"
         CertHash = ""
@@ -188,7 +188,7 @@ Public Class BdpSocketCertificates
     End Function
 
 
-    Private Shared Function _CertificadoPuertoLeer(ByVal Certificado As X509Certificate2, ByVal Config As BdpSocketConfigServer, ByRef DesasociarCertificado As Boolean, ByRef AsociarCertificado As Boolean) As String
+    Private Shared Function _CertificadoPuertoLeer(ByVal Certificado As X509Certificate2, ByVal Config As RenverelSocketConfigServer, ByRef DesasociarCertificado As Boolean, ByRef AsociarCertificado As Boolean) As String
         Dim netsh As New System.Diagnostics.Process
         DesasociarCertificado = False
         AsociarCertificado = True
@@ -226,7 +226,7 @@ Public Class BdpSocketCertificates
     End Function
 
 
-    Private Shared Function _CertificadoPuertoAsociar(ByVal Certificado As X509Certificate2, ByVal Config As BdpSocketConfigServer) As String
+    Private Shared Function _CertificadoPuertoAsociar(ByVal Certificado As X509Certificate2, ByVal Config As RenverelSocketConfigServer) As String
         Dim netsh As New System.Diagnostics.Process
         Try
             netsh.StartInfo.FileName = "netsh.exe"
@@ -247,7 +247,7 @@ Public Class BdpSocketCertificates
     End Function
 
 
-    Private Shared Function _CertificadoPuertoDesasociar(ByVal Certificado As X509Certificate2, ByVal Config As BdpSocketConfigServer) As String
+    Private Shared Function _CertificadoPuertoDesasociar(ByVal Certificado As X509Certificate2, ByVal Config As RenverelSocketConfigServer) As String
         Dim netsh As New System.Diagnostics.Process
         Try
             netsh.StartInfo.FileName = "netsh.exe"
@@ -268,7 +268,7 @@ Public Class BdpSocketCertificates
     End Function
 
 
-    Private Shared Function _GetIp(ByVal Config As BdpSocketConfigServer) As String
+    Private Shared Function _GetIp(ByVal Config As RenverelSocketConfigServer) As String
         If Config.IpAddress Is IPAddress.Any Then
             Return "0.0.0.0"
         End If

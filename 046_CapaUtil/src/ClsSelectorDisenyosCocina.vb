@@ -6,8 +6,8 @@ Public Class ClsSelectorDisenyosCocina
     ''' The monitor designs allow a suffix of at most 5 characters. The _Abono entry uses MONDRV for
     ''' design, CDS and grouping.
     ''' </summary>
-    Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
-        Return New Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)() From {
+    Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
+        Return New Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)() From {
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.MONITOR_Cocina, New MascDisenyos("MONMAT", "MONDRV", 5)},
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.MONITOR_Cocina_Abono, New MascDisenyos("MONDRV", 5)}
         }

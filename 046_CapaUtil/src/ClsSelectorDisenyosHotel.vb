@@ -5,11 +5,11 @@ Imports CapaRecursos
 Public Class ClsSelectorDisenyosHotel
     Inherits SelectorDisenyosBase
 
-    Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
+    Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
         ' Every entry uses the single-mask form, so design, CDS and grouping share one name, for
         ' example H_Factura. The HTML entries take no suffix (0), and the others take up to 10
         ' characters. The confirmation entry matches the one in ClsSelectorDisenyosTPVv31.
-        Return New Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)() From {
+        Return New Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)() From {
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.EnvioDocumentoConfirmacionReserva_HTML, New MascDisenyos("ENVDOCHTML", 0)},
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.Hotel_Factura_Habitacion, New MascDisenyos("H_Factura", 10)},
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.Hotel_Bienvenida, New MascDisenyos("Bienvenida", 10)},

@@ -11,12 +11,12 @@ Public Class ClsSelectorDisenyosTPVv31
     ''' three. For example, ImpresionTicketDev has design TIBMAT, CDS TIBDRV and grouping TIBMAT,
     ''' while its _Abono entry uses TIBDRV for all three.
     ''' </summary>
-    Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
+    Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
         ' Many entries share TIBDRV as their CDS mask, so changing it changes them all. Printed
         ' documents accept a 10-character suffix, and the HTML entries accept 0, meaning no suffix
         ' can be added. A repeated key makes the collection initializer throw when the dictionary
         ' is built. A document kind with no entry here does not appear in DameDisenyos.
-        Return New Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)() From {
+        Return New Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)() From {
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.ImpresionTicketDev, New MascDisenyos("TIBMAT", "TIBDRV", "TIBMAT", 10)},
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.ImpresionTicketDev_Abono, New MascDisenyos("TIBDRV", "TIBDRV", "TIBDRV", 10)},
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.ImpresionBultoDev, New MascDisenyos("TIMMAT", "TIBDRV", "TIBMAT", 10)},

@@ -10,11 +10,11 @@ Public Class ClsSelectorDisenyosV30
     ''' FacturaDev with FRMMAT and FRMDRV. The design mask also serves as the grouping. The _Abono
     ''' entries use their DRV mask for all three.
     ''' </summary>
-    Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
+    Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
         ' Unlike ClsSelectorDisenyosTPVv31, the HTML entries here accept a 3-character suffix, and
         ' the MON_TICK_EMITIDO entries are included. FUSDev and ImpresionPRTDev have no entry, so
         ' they are absent from DameDisenyos for this selector.
-        Return New Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos) From {
+        Return New Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos) From {
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.ImpresionTicketDev, New MascDisenyos("TIBMAT", "TIBDRV", 3)},
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.ImpresionTicketDev_Abono, New MascDisenyos("TIBDRV", 3)},
             {zModImpresionDeclaracions.enumMascaraNombreDisenyo.ImpresionBultoDev, New MascDisenyos("TIMMAT", "TIMDRV", 3)},

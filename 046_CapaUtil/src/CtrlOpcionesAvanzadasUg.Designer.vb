@@ -24,7 +24,7 @@ Partial Class CtrlOpcionesAvanzadasUg
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CtrlOpcionesAvanzadasUg))
-        Me.ToolStripOpcionesAvanzadas = New CapaUtil.ToolStripBDP()
+        Me.ToolStripOpcionesAvanzadas = New CapaUtil.ToolStripRENVEREL()
         Me.ToolStripFiltros = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripAgrupar = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
@@ -110,7 +110,7 @@ Partial Class CtrlOpcionesAvanzadasUg
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents ToolStripOpcionesAvanzadas As ToolStripBDP
+    Friend WithEvents ToolStripOpcionesAvanzadas As ToolStripRENVEREL
     Friend WithEvents ToolStripFiltros As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripAgrupar As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator

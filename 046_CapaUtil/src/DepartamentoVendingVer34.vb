@@ -3,7 +3,7 @@ Option Infer Off
 Imports CapaRecursos
 
 <System.ComponentModel.DefaultEvent("Click")> Partial Public Class DepartamentoVendingVer34
-    Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion
+    Implements IDepartamentoTPVVisualizacion
 
     ''' <summary>
     ''' True while the button is drawn pressed: lighter colour and, if PctReduccionPulsado &gt; 0,
@@ -72,7 +72,7 @@ Imports CapaRecursos
     ''' straight into the fields without a repaint. The border colour setter repaints, and
     ''' ResumeLayout closes the layout suspension.
     ''' </summary>
-    Public Sub EstablecerPropiedades(ByVal iDep As intIDepartamentoTPV.IDepartamentoTPVVisualizacion) Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.EstablecerPropiedades
+    Public Sub EstablecerPropiedades(ByVal iDep As IDepartamentoTPVVisualizacion) Implements IDepartamentoTPVVisualizacion.EstablecerPropiedades
         SuspendLayout()
 
         Me.ColorFondoOLE = iDep.ColorFondoOLE
@@ -280,7 +280,7 @@ Imports CapaRecursos
 
     <System.ComponentModel.Category("Mireto"),
      System.ComponentModel.Description("Texto del botón")>
-    Public Property Descripcion() As String Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.Descripcion
+    Public Property Descripcion() As String Implements IDepartamentoTPVVisualizacion.Descripcion
         Get
             Return mTexto
         End Get
@@ -298,7 +298,7 @@ Imports CapaRecursos
     <System.ComponentModel.Category("Mireto"),
     System.ComponentModel.Description("Color Letra"),
     System.ComponentModel.Bindable(True, System.ComponentModel.BindingDirection.OneWay)>
-    Public Property ColorLetraOLE() As Integer Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.ColorLetraOLE
+    Public Property ColorLetraOLE() As Integer Implements IDepartamentoTPVVisualizacion.ColorLetraOLE
         Get
             ' The colour is exchanged as an OLE integer, so a value written with FromOle reads
             ' back through ToOle.
@@ -314,7 +314,7 @@ Imports CapaRecursos
     <System.ComponentModel.Category("Mireto"),
     System.ComponentModel.Description("Color Fondo"),
     System.ComponentModel.Bindable(True, System.ComponentModel.BindingDirection.OneWay)>
-    Public Property ColorFondoOLE() As Integer Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.ColorFondoOLE
+    Public Property ColorFondoOLE() As Integer Implements IDepartamentoTPVVisualizacion.ColorFondoOLE
         Get
             Return ColorTranslator.ToOle(mColorBoton)
         End Get
@@ -326,13 +326,13 @@ Imports CapaRecursos
         End Set
     End Property
 
-    Public Property drDatos() As System.Data.DataRow Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.drDatos
+    Public Property drDatos() As System.Data.DataRow Implements IDepartamentoTPVVisualizacion.drDatos
     Public Property MantenerSeleccion() As Boolean
 
     <System.ComponentModel.Category("Mireto"),
  System.ComponentModel.Description("Color del borde"),
  System.ComponentModel.Bindable(True, System.ComponentModel.BindingDirection.OneWay)>
-    Public Property ColorBordeOLE() As Integer Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.ColorBordeOLE
+    Public Property ColorBordeOLE() As Integer Implements IDepartamentoTPVVisualizacion.ColorBordeOLE
         Get
             Return ColorTranslator.ToOle(ColorBorde)
         End Get
@@ -346,7 +346,7 @@ Imports CapaRecursos
 
     <System.ComponentModel.Category("Mireto"),
    System.ComponentModel.Description("Grosor del borde del botón (sólo 1 ó 0)")>
-    Public Property TamanyoBorde() As Integer Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.TamanyoBorde
+    Public Property TamanyoBorde() As Integer Implements IDepartamentoTPVVisualizacion.TamanyoBorde
         Get
             Return mTamanyoBorde
         End Get
@@ -376,7 +376,7 @@ Imports CapaRecursos
     <System.ComponentModel.Category("Mireto"),
     System.ComponentModel.Description("Imagen"),
      System.ComponentModel.Bindable(True, System.ComponentModel.BindingDirection.OneWay)>
-    Public Property Imagen() As System.Drawing.Image Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.Imagen
+    Public Property Imagen() As System.Drawing.Image Implements IDepartamentoTPVVisualizacion.Imagen
         Get
             Return mImagen
         End Get
@@ -419,7 +419,7 @@ Imports CapaRecursos
         End Set
     End Property
 
-    Public Property SoyBoton As Boolean Implements intIDepartamentoTPV.IDepartamentoTPVVisualizacion.SoyBoton
+    Public Property SoyBoton As Boolean Implements IDepartamentoTPVVisualizacion.SoyBoton
 
 #Region "Eventos"
 

@@ -49,7 +49,7 @@ Partial Class FormDisenyoHtmlBase
         Me.ColorDialogFondo = New System.Windows.Forms.ColorDialog()
         Me.ColorDialogTexto = New System.Windows.Forms.ColorDialog()
         Me.GrupBoxMensaje = New System.Windows.Forms.GroupBox()
-        Me.htmlEditor = New CapaUtil.RenverelWebBrowser()
+        Me.htmlEditor = New CapaUtil.BdpWebBrowser()
         Me.GroupBoxInicio = New System.Windows.Forms.GroupBox()
         Me.GroupBoxFormato = New System.Windows.Forms.GroupBox()
         Me.GroupBoxInsertar = New System.Windows.Forms.GroupBox()
@@ -521,7 +521,7 @@ Partial Class FormDisenyoHtmlBase
     Friend WithEvents ColorDialogFondo As System.Windows.Forms.ColorDialog
     Friend WithEvents ColorDialogTexto As System.Windows.Forms.ColorDialog
     Friend WithEvents GrupBoxMensaje As System.Windows.Forms.GroupBox
-    Friend WithEvents htmlEditor As CapaUtil.RenverelWebBrowser
+    Friend WithEvents htmlEditor As CapaUtil.BdpWebBrowser
     Friend WithEvents GroupBoxInicio As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBoxFormato As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBoxInsertar As System.Windows.Forms.GroupBox

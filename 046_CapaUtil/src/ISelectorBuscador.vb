@@ -1,4 +1,4 @@
-''' <summary>
+﻿''' <summary>
 ''' Inherits IDisposable, so call Dispose once ShowDialog has returned and its result has been read.
 ''' D and R limit the table and row types to DataTable and DataRow or their subclasses.
 ''' </summary>
@@ -32,6 +32,10 @@ Public Interface ISelectorBuscador(Of D As DataTable, R As DataRow)
     ''' <param name="xMaxIndex"></param>
     ''' <remarks></remarks>
     Overloads Sub EnlaceDatos(Dt As D, xMaxIndex As Integer)
+
+    ReadOnly Property CodSeleccionado As String
+    ReadOnly Property CodSeleccionadoN As String()
+    ReadOnly Property RowSeleccionado As R
 
     Overloads Function ShowDialog() As DialogResult
 

@@ -1,5 +1,5 @@
 Public Class RenverelSocketRequest(Of I, O)
-    Implements IRenverelSocketRequest
+    Implements IBdpSocketRequest
     Implements IDisposable
 
     Protected _Command As String
@@ -17,8 +17,8 @@ Public Class RenverelSocketRequest(Of I, O)
     ''' </summary>
     Private WithEvents _TimeoutTimer As New System.Windows.Forms.Timer
 
-    Public Event FinishedWithError(ErrorDescription As String) Implements IRenverelSocketRequest.FinishedWithError
-    Public Event FinishedOK() Implements IRenverelSocketRequest.FinishedOK
+    Public Event FinishedWithError(ErrorDescription As String) Implements IBdpSocketRequest.FinishedWithError
+    Public Event FinishedOK() Implements IBdpSocketRequest.FinishedOK
 
     ''' <summary>
     ''' Timeout is in milliseconds and goes to Timer.Interval (default 5000 = 5 seconds). It
@@ -33,7 +33,7 @@ Public Class RenverelSocketRequest(Of I, O)
         _Timeout = Timeout
     End Sub
 
-    Public Sub BeginTransaction() Implements IRenverelSocketRequest.BeginTransaction
+    Public Sub BeginTransaction() Implements IBdpSocketRequest.BeginTransaction
         If _IsRunning Then
             Throw New Exception("YA EXISTE UNA TRANSACCIÓN EN CURSO")
         End If
@@ -47,7 +47,7 @@ Public Class RenverelSocketRequest(Of I, O)
         _TimeoutTimer.Start()
     End Sub
 
-    Public Sub EndTransaction(ByVal ResponseData As String) Implements IRenverelSocketRequest.EndTransaction
+    Public Sub EndTransaction(ByVal ResponseData As String) Implements IBdpSocketRequest.EndTransaction
         _TimeoutTimer.Stop()
         ' The lock and the _IsRunning check make finishing happen once. Whichever of reply,
         ' abort or timeout arrives first raises the event, and later calls do nothing.
@@ -69,7 +69,7 @@ Public Class RenverelSocketRequest(Of I, O)
         End SyncLock
     End Sub
 
-    Public Sub AbortTransaction(ByVal sError As String) Implements IRenverelSocketRequest.AbortTransaction
+    Public Sub AbortTransaction(ByVal sError As String) Implements IBdpSocketRequest.AbortTransaction
         _TimeoutTimer.Stop()
         SyncLock _LockFinishTransaction
             If _IsRunning Then
@@ -98,37 +98,37 @@ Public Class RenverelSocketRequest(Of I, O)
         End Get
     End Property
 
-    Public ReadOnly Property Command As String Implements IRenverelSocketRequest.Command
+    Public ReadOnly Property Command As String Implements IBdpSocketRequest.Command
         Get
             Return _Command
         End Get
     End Property
 
-    Public ReadOnly Property sGUID As String Implements IRenverelSocketRequest.sGUID
+    Public ReadOnly Property sGUID As String Implements IBdpSocketRequest.sGUID
         Get
             Return _sGUID
         End Get
     End Property
 
-    Public ReadOnly Property Message As String Implements IRenverelSocketRequest.Message
+    Public ReadOnly Property Message As String Implements IBdpSocketRequest.Message
         Get
             Return _Message
         End Get
     End Property
 
-    Public ReadOnly Property IsRunning As Boolean Implements IRenverelSocketRequest.IsRunning
+    Public ReadOnly Property IsRunning As Boolean Implements IBdpSocketRequest.IsRunning
         Get
             Return _IsRunning
         End Get
     End Property
 
-    Public ReadOnly Property StartTime As Date Implements IRenverelSocketRequest.StartTime
+    Public ReadOnly Property StartTime As Date Implements IBdpSocketRequest.StartTime
         Get
             Return _StartTime
         End Get
     End Property
 
-    Public ReadOnly Property Timeout As Integer Implements IRenverelSocketRequest.Timeout
+    Public ReadOnly Property Timeout As Integer Implements IBdpSocketRequest.Timeout
         Get
             Return _Timeout
         End Get

@@ -11,8 +11,8 @@ Imports System.Threading
 ''' </summary>
 Public Class RenverelSocketServer
     Implements IDisposable
-    Implements IRenverelServicioExterno
-    Implements IRenverelSocketCommandAdder
+    Implements IBdpServicioExterno
+    Implements IBdpSocketCommandAdder
 
     Protected WithEvents _WsServer As New WebSocketServer
     Protected _WsServerFactory As New SocketServerFactory
@@ -25,16 +25,16 @@ Public Class RenverelSocketServer
     ''' Keyed by the SuperWebSocket SessionID. The connect and close handlers lock this
     ''' dictionary while changing it.
     ''' </summary>
-    Protected _SessionList As New Dictionary(Of String, RenverelSocketSession)
+    Protected _SessionList As New Dictionary(Of String, BdpSocketSession)
 
-    Public Sub New(ByVal Config As RenverelSocketConfigServer, ByVal Login As IRenverelSocketCommandLogin, ByVal ActivarLog As Boolean)
+    Public Sub New(ByVal Config As RenverelSocketConfigServer, ByVal Login As IBdpSocketCommandLogin, ByVal ActivarLog As Boolean)
         _Config = Config
         _activarLog = ActivarLog
         _TransacProc = New RenverelSocketTransactionProcessor()
         _TransacProc.SetCommandLogin(Login)
     End Sub
 
-    Public Sub New(ByVal Config As RenverelSocketConfigServer, ByVal Login As IRenverelSocketCommandLogin, ByVal tokenValidator As IJWTValidator, ByVal statelessAuthConfig As IStatelessAuthConfig, ByVal ActivarLog As Boolean)
+    Public Sub New(ByVal Config As RenverelSocketConfigServer, ByVal Login As IBdpSocketCommandLogin, ByVal tokenValidator As IJWTValidator, ByVal statelessAuthConfig As IStatelessAuthConfig, ByVal ActivarLog As Boolean)
         _Config = Config
         _activarLog = ActivarLog
         _TransacProc = New RenverelSocketTransactionProcessor(tokenValidator, statelessAuthConfig)
@@ -45,14 +45,14 @@ Public Class RenverelSocketServer
     ''' Returns "" on success, otherwise an error text. The first failing check returns before
     ''' Setup runs. The cast throws if the argument is not a RenverelSocketConfigServer.
     ''' </summary>
-    Public Function Configuracion(config1 As IConfiguracionServicioExterno) As String Implements IRenverelServicioExterno.Configuracion
+    Public Function Configuracion(config1 As IConfiguracionServicioExterno) As String Implements IBdpServicioExterno.Configuracion
         Dim config As RenverelSocketConfigServer = CType(config1, RenverelSocketConfigServer)
         If config.EsConexionSSL Then
-            Dim sError As String = RenverelSocketCertificates.CheckHostList(config.ListeningDomain)
+            Dim sError As String = BdpSocketCertificates.CheckHostList(config.ListeningDomain)
             If sError <> "" Then
                 Return sError
             End If
-            sError = RenverelSocketCertificates.ComprobarCertificado(config)
+            sError = BdpSocketCertificates.ComprobarCertificado(config)
             If sError <> "" Then
                 Return sError
             End If
@@ -62,7 +62,7 @@ Public Class RenverelSocketServer
                 Dim sThumbprint As String = ""
                 ' Fills sStoreName and sThumbprint through its ByRef arguments. They are used
                 ' only when no error text comes back.
-                sError = RenverelSocketCertificates.AsociarCertificadoSSL_ToPort(config, sStoreName, sThumbprint)
+                sError = BdpSocketCertificates.AsociarCertificadoSSL_ToPort(config, sStoreName, sThumbprint)
                 If sError <> "" Then
                     Return sError
                 End If
@@ -135,7 +135,7 @@ Public Class RenverelSocketServer
     End Function
 
 
-    Public Function Iniciar() As String Implements IRenverelServicioExterno.Iniciar
+    Public Function Iniciar() As String Implements IBdpServicioExterno.Iniciar
         Throw New NotImplementedException()
     End Function
 
@@ -154,7 +154,7 @@ Public Class RenverelSocketServer
         End Try
     End Sub
 
-    Public Function Parar() As String Implements IRenverelServicioExterno.Parar
+    Public Function Parar() As String Implements IBdpServicioExterno.Parar
         Throw New NotImplementedException()
     End Function
 
@@ -163,7 +163,7 @@ Public Class RenverelSocketServer
     ''' request is registered before sending so that a fast reply can find it. For an unknown
     ''' SessionID nothing is registered and False is returned.
     ''' </summary>
-    Public Function SendRequest(ByVal Request As IRenverelSocketRequest, ByVal SessionID As String) As Boolean
+    Public Function SendRequest(ByVal Request As IBdpSocketRequest, ByVal SessionID As String) As Boolean
         Dim oSession As WebSocketSession = _WsServer.GetSessionByID(SessionID)
         If oSession Is Nothing Then
             Return False
@@ -174,12 +174,12 @@ Public Class RenverelSocketServer
         End If
     End Function
 
-    Public Sub AddCommand(ByVal Command As IRenverelSocketCommand, Optional ByVal IsEncrypted As Boolean = False) Implements IRenverelSocketCommandAdder.AddCommand
+    Public Sub AddCommand(ByVal Command As IBdpSocketCommand, Optional ByVal IsEncrypted As Boolean = False) Implements IBdpSocketCommandAdder.AddCommand
         Command.IsEncrypted = IsEncrypted
         _TransacProc.AddCommand(Command)
     End Sub
 
-    Public Sub AddCommandEX(ByVal Command As IRenverelSocketCommand, ByVal IsBlock As Boolean, Optional ByVal IsEncrypted As Boolean = False) Implements IRenverelSocketCommandAdder.AddCommandEX
+    Public Sub AddCommandEX(ByVal Command As IBdpSocketCommand, ByVal IsBlock As Boolean, Optional ByVal IsEncrypted As Boolean = False) Implements IBdpSocketCommandAdder.AddCommandEX
         Command.IsEncrypted = IsEncrypted
         Command.IsBlock = IsBlock
         _TransacProc.AddCommand(Command)
@@ -189,7 +189,7 @@ Public Class RenverelSocketServer
     ''' IsEncrypted is forced False here, because encryption is set per direction through
     ''' InputIsEncrypted and OutputIsEncrypted.
     ''' </summary>
-    Public Sub AddCommandJwtAuth(ByVal Command As IRenverelSocketCommand, ByVal IsBlock As Boolean, ByVal InputIsEncrypted As Boolean, ByVal OutputIsEncrypted As Boolean, ByVal NeedJwtAuthenticacion As Boolean) Implements IRenverelSocketCommandAdder.AddCommandJwtAuth
+    Public Sub AddCommandJwtAuth(ByVal Command As IBdpSocketCommand, ByVal IsBlock As Boolean, ByVal InputIsEncrypted As Boolean, ByVal OutputIsEncrypted As Boolean, ByVal NeedJwtAuthenticacion As Boolean) Implements IBdpSocketCommandAdder.AddCommandJwtAuth
         Command.InputIsEncrypted = InputIsEncrypted
         Command.OutputIsEncrypted = OutputIsEncrypted
         Command.IsEncrypted = False
@@ -198,7 +198,7 @@ Public Class RenverelSocketServer
         _TransacProc.AddCommand(Command)
     End Sub
 
-    Public Sub RemoveCommand(ByVal Command As IRenverelSocketCommand) Implements IRenverelSocketCommandAdder.RemoveCommand
+    Public Sub RemoveCommand(ByVal Command As IBdpSocketCommand) Implements IBdpSocketCommandAdder.RemoveCommand
         _TransacProc.RemoveCommand(Command)
     End Sub
 
@@ -206,7 +206,7 @@ Public Class RenverelSocketServer
         Dim sIP As String = session.SocketSession.RemoteEndPoint.ToString.Split(":"c).FirstOrDefault()
         SyncLock _SessionList
             If Not _SessionList.ContainsKey(session.SessionID) Then
-                Dim oNewRenverelSocketSession As New RenverelSocketSession(session.AppServer.Config.Ip, session.AppServer.Config.Port, sIP)
+                Dim oNewRenverelSocketSession As New BdpSocketSession(session.AppServer.Config.Ip, session.AppServer.Config.Port, sIP)
                 oNewRenverelSocketSession.SessionID = session.SessionID
                 oNewRenverelSocketSession.Login = ""
                 oNewRenverelSocketSession.Password = ""
@@ -235,7 +235,7 @@ Public Class RenverelSocketServer
             If Not _SessionList.ContainsKey(session.SessionID) Then
                 Return
             End If
-            Dim oRenverelSocketSession As RenverelSocketSession = _SessionList.Item(session.SessionID)
+            Dim oRenverelSocketSession As BdpSocketSession = _SessionList.Item(session.SessionID)
             ' One log file per day, named by yyyyMMdd plus "_Sinqro". idConsulta pairs each
             ' request line with its response line.
             Dim logSinqro = New LogEnFichero(zClsAplicacion.Rutas.Logs, $"{Date.Now:yyyyMMdd}_Sinqro", "")

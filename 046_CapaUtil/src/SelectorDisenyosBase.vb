@@ -1,5 +1,5 @@
 Public MustInherit Class SelectorDisenyosBase
-    Dim mDicMaskXenumMask As Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
+    Dim mDicMaskXenumMask As Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
 
     Public Sub New()
         CrearDisenyosPorDefecto()
@@ -8,7 +8,7 @@ Public MustInherit Class SelectorDisenyosBase
     ''' Built on the first call and then cached, so every later call returns the same instance,
     ''' including any changes a caller made to it.
     ''' </summary>
-    Public Function DameDisenyos() As Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
+    Public Function DameDisenyos() As Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
         If mDicMaskXenumMask Is Nothing Then
             mDicMaskXenumMask = CrearDisenyosPorDefecto()
         End If
@@ -18,5 +18,5 @@ Public MustInherit Class SelectorDisenyosBase
     ''' This is called from the base constructor, before a derived constructor body runs, so an
     ''' override must not rely on state set there.
     ''' </summary>
-    Protected MustOverride Function CrearDisenyosPorDefecto() As Dictionary(Of CapaRecursos.zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
+    Protected MustOverride Function CrearDisenyosPorDefecto() As Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
 End Class

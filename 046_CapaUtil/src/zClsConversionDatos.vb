@@ -2677,7 +2677,7 @@ Public Class zClsConversionDatos
     ''' Backs up the origin database to a share on the destination machine and restores it there
     ''' under the destination database name. Returns an empty string on success, or the error text.
     ''' </summary>
-    Public Function RecuperarRestaurar_Bd(sqlConexOrigen As zClsAplicacion.ConexRenverel.ConexionSQL, sqlConexDestino As zClsAplicacion.ConexRenverel.ConexionSQL) As String
+    Public Function RecuperarRestaurar_Bd(sqlConexOrigen As zClsAplicacion.ConexBdp.ConexionSQL, sqlConexDestino As zClsAplicacion.ConexBdp.ConexionSQL) As String
         Dim sufijo = "TempConv"
 
         Dim bdDestino As String = $"\\{sqlConexDestino.Maquina}\{sufijo}"
@@ -2818,7 +2818,7 @@ Public Class zClsConversionDatos
 
     End Function
 
-    Public Shared Function ActualizarVistasSQL(conexsql As ConexRenverel.ConexionSQL) As String
+    Public Shared Function ActualizarVistasSQL(conexsql As ConexBdp.ConexionSQL) As String
         Return ActualizarVistasSQL(conexsql.CadenaConexionBD())
     End Function
 

@@ -58,7 +58,7 @@ Partial Public Class zContenedorPLUsBalanza
 
     End Sub
 
-    Public Sub New(ByVal PLUs() As EstructuraPLU)
+    Public Sub New(ByVal PLUs() As ModTiposTpv.EstructuraPLU)
         Me.New()
         ' The array is stored directly, without the PLUs setter, so no redraw flags are set and
         ' the page does not change.
@@ -1098,7 +1098,7 @@ Partial Public Class zContenedorPLUsBalanza
     End Function
 
     'Area de gestión del array de PLUs
-    Private Sub AsignarArray(ByVal PLUs() As EstructuraPLU, Optional ByVal ForzarRedibujado As Boolean = False)
+    Private Sub AsignarArray(ByVal PLUs() As ModTiposTpv.EstructuraPLU, Optional ByVal ForzarRedibujado As Boolean = False)
         Dim i As Integer
 
         Me.mPLUs = PLUs

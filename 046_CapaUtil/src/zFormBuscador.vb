@@ -15,19 +15,19 @@ Public Class zFormBuscador : Implements ISelectorBuscador(Of DataTable, DataRow)
         shSelectorDefecto = s
     End Sub
 
-    Public ReadOnly Property CodSeleccionado As String
+    Public ReadOnly Property CodSeleccionado As String Implements ISelectorBuscador(Of DataTable, DataRow).CodSeleccionado
         Get
             Return Me.mSelector.CodSeleccionado
         End Get
     End Property
 
-    Public ReadOnly Property CodSeleccionadoN As String()
+    Public ReadOnly Property CodSeleccionadoN As String() Implements ISelectorBuscador(Of DataTable, DataRow).CodSeleccionadoN
         Get
             Return Me.mSelector.CodSeleccionadoN
         End Get
     End Property
 
-    Public ReadOnly Property RowSeleccionado As System.Data.DataRow
+    Public ReadOnly Property RowSeleccionado As System.Data.DataRow Implements ISelectorBuscador(Of DataTable, DataRow).RowSeleccionado
         Get
             Return Me.mSelector.RowSeleccionado
         End Get

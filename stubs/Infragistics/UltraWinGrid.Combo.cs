@@ -12,6 +12,7 @@ namespace Infragistics.Win.UltraWinGrid
     [DefaultBindingProperty("Value")]
     public class UltraCombo : UltraGridBase
     {
+        public IUIElementCreationFilter CreationFilter { get; set; }
         private readonly ComboBox box;
         private string displayMember, valueMember;
         private object value;
