@@ -16,7 +16,7 @@ Public Class DatarowFATS
     Public Function CampoDecimal(ByVal i As Integer, Optional ByVal valorsiError As Decimal = 0) As Decimal
 
         ' Not inside Try, so a DBNull value or a missing column raises here.
-        CampoDecimal = zDecimales.CDecBdp(CStr(dr("C" & i)), valorsiError)
+        CampoDecimal = zDecimales.CDecRenverel(CStr(dr("C" & i)), valorsiError)
 
     End Function
 

@@ -48,7 +48,7 @@ Public Class FormConversionSINO
             zInterCU.MessageBoxOk(resultado, zMsgBox.EstiloBasico.Medio, 0, False)
         Else
             convertido = True
-            zInterCU.MessageBoxBDP(Traduc(5745), "", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information, Windows.Forms.MessageBoxDefaultButton.Button1,
+            zInterCU.MessageBoxRENVEREL(Traduc(5745), "", Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Information, Windows.Forms.MessageBoxDefaultButton.Button1,
                                     zMsgBox.EstiloBasico.Medio, 0, False)
         End If
 

@@ -595,7 +595,7 @@ Imports Infragistics.Win.UltraWinEditors
             ' the list is still returned. An empty numeric box gives DBNull; text mode gives ""
             ' for Nothing.
             If mTipoBuscador = enumTipoBuscadorCodigo.Numerico Then
-                If Text Is Nothing OrElse Text = "" Then Return DBNull.Value Else Return zDecimales.CDecBdp(Me.Text, 0D)
+                If Text Is Nothing OrElse Text = "" Then Return DBNull.Value Else Return zDecimales.CDecRenverel(Me.Text, 0D)
             Else
                 If Text Is Nothing Then Return "" Else Return Me.Text
             End If
@@ -609,7 +609,7 @@ Imports Infragistics.Win.UltraWinEditors
     Public Property ValueDecimal() As Decimal
         Get
             If mTipoBuscador = enumTipoBuscadorCodigo.Numerico Then
-                Return zDecimales.CDecBdp(Me.Text, 0D)
+                Return zDecimales.CDecRenverel(Me.Text, 0D)
             Else
                 Return 0
             End If
@@ -633,7 +633,7 @@ Imports Infragistics.Win.UltraWinEditors
                     ' Convert.ToInt32 rounds to the nearest even number (2.5 gives 2) and throws
                     ' outside the Int32 range; ValorSiError is returned in that case. Text mode
                     ' returns 0 whatever ValorSiError is.
-                    Return Convert.ToInt32(zDecimales.CDecBdp(Me.Text, ValorSiError))
+                    Return Convert.ToInt32(zDecimales.CDecRenverel(Me.Text, ValorSiError))
                 Catch ex As Exception
                     Return ValorSiError
                 End Try

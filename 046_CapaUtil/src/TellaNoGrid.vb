@@ -1096,7 +1096,7 @@ Public Class TellaNoGrid
             Else
                 mens = Traducs.Traducs.Traduc(6693)
             End If
-            If zInterCU.MessageBoxBDP(mens, zClsTraducConfig.MiretoAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.No Then
+            If zInterCU.MessageBoxRENVEREL(mens, zClsTraducConfig.MiretoAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.No Then
                 e.Cancel = True
             End If
         End If

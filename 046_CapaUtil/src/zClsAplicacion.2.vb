@@ -540,7 +540,7 @@ Partial Public Class zClsAplicacion
             ' not bring it back.
             If Me.CfinPreBorrar Then Me.Cfin.BorrarBaseDatos()
 
-            If zInterCU.MessageBoxBDP(String.Format(Traduc(6225), vbCrLf + vbCrLf, VersionIni, VersionFin), "", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Grande) = DialogResult.Cancel Then
+            If zInterCU.MessageBoxRENVEREL(String.Format(Traduc(6225), vbCrLf + vbCrLf, VersionIni, VersionFin), "", MessageBoxButtons.OKCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Grande) = DialogResult.Cancel Then
                 zClsAplicacion.MostrarSplash()
                 Return Traduc(6227)
             End If

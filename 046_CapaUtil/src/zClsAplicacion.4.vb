@@ -644,7 +644,7 @@ Partial Public Class zClsAplicacion
             DatosFila = TaFmtBD.Rows.Find(Aux)
             If DatosFila IsNot Nothing Then
                 Precision = DatosFila("NUMERIC_PRECISION") : Scale = DatosFila("NUMERIC_SCALE")
-                vf = zDecimales.RoundBdp(v, Scale, MidpointRounding.AwayFromZero)
+                vf = zDecimales.RoundRenverel(v, Scale, MidpointRounding.AwayFromZero)
                 ' Example with precision 5 and scale 2: 1234.567 rounds to 1234.57, which reaches
                 ' Max = 10^3 = 1000, so it becomes Max - Min = 1000 - 0.01 = 999.99. Only the
                 ' upper bound is applied here.

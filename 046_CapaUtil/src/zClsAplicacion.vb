@@ -288,7 +288,7 @@ Partial Public Class zClsAplicacion
     ''' </summary>
     Public Shared Function MessageBoxSinSplash(Text As String, Buttons As MessageBoxButtons, Icon As MessageBoxIcon, DefaultButton As MessageBoxDefaultButton) As DialogResult
         OcultarSplash()
-        Dim resultado As DialogResult = zInterCU.MessageBoxBDP(Text, zClsTraducConfig.KdiAtencion, Buttons, Icon, DefaultButton, zMsgBox.EstiloBasico.Medio, 0, False)
+        Dim resultado As DialogResult = zInterCU.MessageBoxRENVEREL(Text, zClsTraducConfig.KdiAtencion, Buttons, Icon, DefaultButton, zMsgBox.EstiloBasico.Medio, 0, False)
         MostrarSplash()
         Return resultado
     End Function
@@ -444,7 +444,7 @@ Partial Public Class zClsAplicacion
         Dim filename As String = Rutas.DatosAplicacion2_TodasLasEmpresas & "\Codterm.ini"
         mTerminalDefecto = 0
         If My.Computer.FileSystem.FileExists(filename) Then
-            mTerminalDefecto = zDecimales.CDecBdp(My.Computer.FileSystem.ReadAllText(filename), 0)
+            mTerminalDefecto = zDecimales.CDecRenverel(My.Computer.FileSystem.ReadAllText(filename), 0)
             mTerminalDefectoAsignado = True
         End If
         If mTerminalDefecto = 0 Then
@@ -803,7 +803,7 @@ Partial Public Class zClsAplicacion
     ''' </summary>
     Public Shared Function ControlReconexionesDescartarDatosDesconexion() As Boolean
         If ControlReconexionesExisteTestigo() Then
-            If zInterCU.MessageBoxBDP(TRADUCC.Traduc(13805) & vbCrLf & vbCrLf & TRADUCC.Traduc(11418), zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) <> DialogResult.Yes Then
+            If zInterCU.MessageBoxRENVEREL(TRADUCC.Traduc(13805) & vbCrLf & vbCrLf & TRADUCC.Traduc(11418), zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Error, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) <> DialogResult.Yes Then
                 Return False
             Else
                 ControlReconexionesBorrarTestigo()

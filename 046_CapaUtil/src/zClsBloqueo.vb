@@ -31,7 +31,7 @@ Public Class zClsBloqueo
             Case Else
                 Mensaje = Traducs.Traducs.Traduc(8032)
         End Select
-        zInterCU.MessageBoxBDP(Mensaje, zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+        zInterCU.MessageBoxRENVEREL(Mensaje, zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
     End Sub
 
     ''' <summary>

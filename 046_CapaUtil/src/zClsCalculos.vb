@@ -18,11 +18,11 @@ Public Class zClsCalculos
 
         ReDim result(LP.GetUpperBound(0))
 
-        V = zDecimales.RoundBdp(V, nDecimales, MidpointRounding.AwayFromZero)
+        V = zDecimales.RoundRenverel(V, nDecimales, MidpointRounding.AwayFromZero)
 
-        sumatorio = zDecimales.RoundBdp(zClsCalculos.Sumatorio(LP), nDecimales, MidpointRounding.AwayFromZero)
+        sumatorio = zDecimales.RoundRenverel(zClsCalculos.Sumatorio(LP), nDecimales, MidpointRounding.AwayFromZero)
 
-        sumatorioPV = zDecimales.RoundBdp(sumatorio + V, nDecimales, MidpointRounding.AwayFromZero)
+        sumatorioPV = zDecimales.RoundRenverel(sumatorio + V, nDecimales, MidpointRounding.AwayFromZero)
         Dim sumatorioP As [Decimal]
 
         For i = 0 To LP.GetUpperBound(0)
@@ -43,7 +43,7 @@ Public Class zClsCalculos
 
             'Sumale su parte proporcional
             result(i) = LP(i) + (V * prop)
-            result(i) = zDecimales.RoundBdp(result(i), nDecimales, MidpointRounding.AwayFromZero)
+            result(i) = zDecimales.RoundRenverel(result(i), nDecimales, MidpointRounding.AwayFromZero)
 
             sumatorioP += result(i)
 
@@ -55,7 +55,7 @@ Public Class zClsCalculos
             Dim Error_ As [Decimal] = sumatorioP - sumatorioPV
             result(numMayor) -= Error_
 
-            result(numMayor) = zDecimales.RoundBdp(result(numMayor), nDecimales, MidpointRounding.AwayFromZero)
+            result(numMayor) = zDecimales.RoundRenverel(result(numMayor), nDecimales, MidpointRounding.AwayFromZero)
 
         End If
 

@@ -125,13 +125,13 @@ Public Class zClsModifInternaBase
     End Function
     Public Shared Function zComandoDecimal(s As String) As [Decimal]
 
-        Return zDecimales.CDecBdp(s, 0)
+        Return zDecimales.CDecRenverel(s, 0)
 
     End Function
 
     Public Shared Function zComandoInteger(s As String) As Integer
 
-        Return Convert.ToInt32(zDecimales.CDecBdp(s, 0))
+        Return Convert.ToInt32(zDecimales.CDecRenverel(s, 0))
 
 
     End Function

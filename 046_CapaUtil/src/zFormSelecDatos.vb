@@ -174,7 +174,7 @@ Public Class zFormSelecDatos
         ' day, and equal values pass.
         If Y.Caption1 Is Nothing = False And Y.Caption2 Is Nothing = False Then
             If DateTimePicker1.Value > DateTimePicker2.Value Then
-                zInterCU.MessageBoxBDP(Traduc(3899), zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+                zInterCU.MessageBoxRENVEREL(Traduc(3899), zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             End If
         End If
@@ -214,7 +214,7 @@ Public Class zFormSelecDatos
             If Y.Value10 = "" Then Vacio = True
         End If
         If Vacio = True Then
-            zInterCU.MessageBoxBDP(Traduc(4124), zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+            zInterCU.MessageBoxRENVEREL(Traduc(4124), zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 

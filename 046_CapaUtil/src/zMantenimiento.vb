@@ -2258,7 +2258,7 @@ Public Class zMantenimiento
                 ' Validation exceptions are reported, not rethrown, so the column change itself is
                 ' kept.
                 If MostrarMensajesError Then
-                    zInterCU.MessageBoxBDP(Traducs.Traducs.Traduc(8036) _
+                    zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(8036) _
                     & " " & e.Column.ColumnName, "!", MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
                 End If
 

@@ -1563,7 +1563,7 @@ Public Class zTableAdapter
                 Next
             End Using
 
-            zInterCU.MessageBoxBDP("Error irrecuperable accediendo a datos. Se saldrá de la aplicación", "ATENCIÓN", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+            zInterCU.MessageBoxRENVEREL("Error irrecuperable accediendo a datos. Se saldrá de la aplicación", "ATENCIÓN", MessageBoxButtons.OK, MessageBoxIcon.Hand, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
 
             mReintentarConsulta = False
 
