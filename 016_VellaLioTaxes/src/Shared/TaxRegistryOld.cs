@@ -1,6 +1,5 @@
 using System;
 using System.Collections.Generic;
-using System.Runtime.InteropServices.ObjectiveC;
 
 namespace VellaLio.Taxes.Shared
 {

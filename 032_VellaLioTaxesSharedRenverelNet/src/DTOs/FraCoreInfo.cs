@@ -57,7 +57,7 @@ namespace VellaLio.Taxes.SharedRenverelNet.DTOs
         public string NIF_Emisor = "";
 
         public FiscalDocumentTypeID TipoDocumento = FiscalDocumentTypeID.FacturaCompleta;
-        public IdDocumentTypeID Destinatario_TipoID = IdDocumentTypeID.NIF_IVA;
+        public IdDocumentTypeID Destinatario_TipoID = IdDocumentTypeID.EU_VAT;
         public string Destinatario_ValorID = "";
         public string Destinatario_Descripcion = "";
 
