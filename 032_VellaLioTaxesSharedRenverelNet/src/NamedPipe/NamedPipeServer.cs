@@ -148,7 +148,8 @@ namespace VellaLio.Taxes.SharedRenverelNet.NamedPipe
                             if (pipeServer.IsConnected == true)
                             {
                                 pipeServer.Flush();
-                                pipeServer.WaitForPipeDrain();
+                                if (Environment.OSVersion.Platform == PlatformID.Win32NT) // Mono en Unix no implementa WaitForPipeDrain
+                                    pipeServer.WaitForPipeDrain();
                             }
                             pipeServer.Dispose();
 

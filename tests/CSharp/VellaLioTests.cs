@@ -1,0 +1,57 @@
+using System;
+using System.Diagnostics;
+using System.IO;
+using VellaLio.Taxes.Shared;
+using VellaLio.Taxes.SharedRenverelNet;
+using VellaLio.Taxes.SharedRenverelNet.DTOs;
+using VellaLio.Taxes.SharedRenverelNet.NamedPipe;
+using Xunit;
+
+namespace Backend.Tests
+{
+    public class VellaLioTests
+    {
+        class JsonSerialization : ICmdSerialization
+        {
+            public string SerializeObject(object obj) => Newtonsoft.Json.JsonConvert.SerializeObject(obj);
+            public T DeserializeObject<T>(string value) => Newtonsoft.Json.JsonConvert.DeserializeObject<T>(value);
+        }
+
+        class EchoFunction : CmdFunction<CmdEcho_OUT, CmdEcho_IN>
+        {
+            readonly ICmdSerialization serialization = new JsonSerialization();
+            public override string Name => CommandInfo.ID_ComandoEcho;
+            protected override ICmdSerialization CmdSerialization => serialization;
+            public override CmdEcho_OUT Execute(CmdEcho_IN cmd) => new CmdEcho_OUT { EchoOut = cmd.EchoIn.ToUpperInvariant() };
+        }
+
+        static string PipeKey() => "vl" + Guid.NewGuid().ToString("N").Substring(0, 10);
+
+        // 032: a command goes through the named-pipe client to the other side's server and is answered.
+        [Fact]
+        public void NamedPipeCommandIsAnswered()
+        {
+            var key = PipeKey();
+            var a = CommandInfo.PipeNetToOne(key);
+            var b = CommandInfo.PipeOneToNet(key);
+            var log = new VellaLio.Taxes.SharedRenverelNet.LogUtils.LogNeutro();
+            using (var server = new NamedPipeDuplexCMD(a, b, new JsonSerialization(), log))
+            using (var client = new NamedPipeDuplexCMD(b, a, new JsonSerialization(), log))
+            {
+                server.AddProcesadorComandoRemoto(new EchoFunction());
+                Assert.True(server.ServerEnFuncionamiento, server.ServerMensajeError);
+
+                var (answer, error) = client.EjecutaComandoRemoto<CmdEcho_OUT, CmdEcho_IN>(
+                    new CmdEcho_IN { EchoIn = "hola" }, CommandInfo.ID_ComandoEcho, CommandInfo.Timeout_ComandoEcho);
+
+                Assert.Equal("", error);
+                Assert.Equal("HOLA", answer.EchoOut);
+
+                var (none, unknown) = client.EjecutaComandoRemoto<CmdEcho_OUT, CmdEcho_IN>(
+                    new CmdEcho_IN { EchoIn = "x" }, "CmdNoSuch", CommandInfo.Timeout_ComandoEcho);
+                Assert.Null(none);
+                Assert.NotEqual("", unknown);
+            }
+        }
+    }
+}
