@@ -1,4 +1,3 @@
-using VellaLio.Infrastructure.Resultados;
 using VellaLio.Infrastructure.Web;
 using System;
 using System.Net.Http;

@@ -25,6 +25,6 @@ public class TraducUtils<T>
         {
             return [];
         }
-        return att.Languages.Split(',', StringSplitOptions.RemoveEmptyEntries).ToList();
+        return att.Languages.Split(new[] { ',' }, StringSplitOptions.RemoveEmptyEntries).ToList();
     }
 }
