@@ -1,6 +1,8 @@
 using System;
 using System.Diagnostics;
 using System.IO;
+using VellaLio.Infrastructure;
+using VellaLio.Taxes;
 using VellaLio.Taxes.Shared;
 using VellaLio.Taxes.SharedRenverelNet;
 using VellaLio.Taxes.SharedRenverelNet.DTOs;
@@ -52,6 +54,42 @@ namespace Backend.Tests
                 Assert.Null(none);
                 Assert.NotEqual("", unknown);
             }
+        }
+        // 064: a result gathers the messages of several steps; warnings are no errors, an exception stops validation.
+        [Fact]
+        public void ResultGathersMessagesAndTellsErrors()
+        {
+            var step1 = new ResultBuilder().Add(Message.NewWarning("W1", "aviso"));
+            Assert.True(step1.IsOK);
+
+            var step2 = new ResultBuilder().Add(Message.NewUserError("E1", "error de usuario"));
+            var all = new ResultBuilder().Add(step1, step2);
+
+            Assert.Equal(2, all.Count);
+            Assert.Equal(1, all.CountErrors);
+            Assert.True(all.HasErrors);
+            Assert.False(all.StopsValidation());
+            Assert.Equal("E1", all.GetErrors().Messages[0].Id);
+
+            all.Add(Message.NewExceptionError("X1", new InvalidOperationException("fallo", new Exception("interno"))));
+            Assert.True(all.StopsValidation());
+            Assert.Equal("fallo -> interno", all.Messages[2].Description);
+        }
+
+        // 016: the invoice types are told apart as the tax rules need (simplified, complete, rectifying).
+        [Fact]
+        public void InvoiceTypesAreClassified()
+        {
+            Assert.True(FiscalDocumentTypeID.FacturaCompleta.EsFraCompleta());
+            Assert.False(FiscalDocumentTypeID.FacturaCompleta.EsRectificativa());
+
+            Assert.True(FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada.EsFraSimplificada());
+            Assert.False(FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada.EsFraIdentificada());
+            Assert.True(FiscalDocumentTypeID.FacturaSimplificadaIdentificada.EsFraIdentificada());
+
+            Assert.True(FiscalDocumentTypeID.FacturaRectifDeFraSimplif.EsRectificativa());
+            Assert.False(FiscalDocumentTypeID.FacturaRectifDeFraSimplif.EsFraCompleta());
+            Assert.False(FiscalDocumentTypeID.FacturaRectifDeFraSimplif.EsFraIdentificada());
         }
     }
 }
