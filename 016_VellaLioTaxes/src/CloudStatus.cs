@@ -19,5 +19,14 @@ namespace VellaLio.Taxes
 
 		Saved = 8,
 		Duplicated = 9,
+		// Members the tax model (054) names, from its newer version.
+		NotApplicable,
+		Unsent,
+		Sent,
+		SentPartial,
+		SentError,
+		Copy,
+		CopyPartial,
+		CopyError,
 	}
 }

@@ -7,6 +7,8 @@ namespace VellaLio.Taxes
 		TBAI_BIZKAIA_1_2_2 = 2,
 		TBAI_GIPUZKOA_1_2_2= 3,
 		VERIFACTU_1_0      = 4,
+		// Members the tax model (054) names, from its newer version.
+		NO_VERI_FACTU,
 	}
 
 	public enum TaxSendingMode
@@ -14,7 +16,19 @@ namespace VellaLio.Taxes
 		Manual               	= 0, //No se envian automáticamente, el usuario lo hará manualmente
 		ShiftClosing   			= 1, //Envío automático al cierre del turno
 		Immediate 				= 2, //Envío automático a la grabación del documento
-		OnDemand          		= 3
+		OnDemand          		= 3,
+		// Members the tax model (054) names, from its newer version.
+		None,
+		Hash,
+		Cloud,
+		EmailRequest,
+		Produccion,
+		Pruebas,
+		Baliogabe,
+		VeriFactu,
+		NoVeriFactu,
+		VeriFactu_NoVerifactu,
+		UnderRequirement,
 	}
 
 	public enum TaxRegionID

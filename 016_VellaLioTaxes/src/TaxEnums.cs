@@ -8,7 +8,11 @@ namespace VellaLio.Taxes
 		RESIDENCE_CERT = 3,
 		FOREIGN_OFFICIAL_ID = 4,
 		NO_ID = 5,
-		OTHER = 99
+		OTHER = 99,
+		// Members the tax model (054) names, from its newer version.
+		IDType02,
+		NONE,
+		NIF_IVA,
 	}
 
 	/*** Tipo emisor factura (FC) ***/
@@ -16,7 +20,15 @@ namespace VellaLio.Taxes
 	{
 		LegalEntity = 0,       /* Sociedad */
 		Person = 1, /* Persona física */
-		CommunityOfGoods = 2   /* Comunidad de bienes / Herencia yacente */
+		CommunityOfGoods = 2,  /* Comunidad de bienes / Herencia yacente */
+		// Members the tax model (054) names, from its newer version.
+		NaturalPersonNIF,
+		NIF,
+		NIE,
+		NIF_IVA,
+		FISICA,
+		Undefined,
+		DefinedByCustomer,
 	}
 
 	public enum ProductOrService

@@ -116,6 +116,6 @@ public class BuyerInfo
         if (InvoiceIssuerType == InvoiceIssuerType.NaturalPersonNIF && string.IsNullOrWhiteSpace(Surname1))
             return Resources.Error_Apellido_Vacio.ToResult();
 
-        return Result.OK;
+        return Result.OK_static;
     }
 }

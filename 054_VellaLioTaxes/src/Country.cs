@@ -81,7 +81,7 @@ public class Country
     public static Country FromAlpha2ISO(string alpha2ISO)
     {
         if (string.IsNullOrWhiteSpace(alpha2ISO)) return Country_Set.NONE;
-        if (Country_Set.ByAlpha2ISO.TryGetValue(alpha2ISO, out var country) && country != null) return country;
+        if (Country_Set.CountriesByAlpha2.TryGetValue(alpha2ISO, out var country) && country != null) return country;
         return Country_Set.NONE;
     }
 
@@ -89,14 +89,14 @@ public class Country
     public static Country FromAlpha3ISO(string alpha3ISO)
     {
         if (string.IsNullOrWhiteSpace(alpha3ISO)) return Country_Set.NONE;
-        if (Country_Set.ByAlpha3ISO.TryGetValue(alpha3ISO, out var country) && country != null) return country;
+        if (Country_Set.CountriesByAlpha3.TryGetValue(alpha3ISO, out var country) && country != null) return country;
         return Country_Set.NONE;
     }
 
     /// <summary>Gets an instance of <see cref="Country"/> class (or the 'NONE-country' instance) using the numeric ISO code.</summary>
     public static Country FromNumericISO(int numericISO)
     {
-        if (Country_Set.ByNumericISO.TryGetValue(numericISO, out var country) && country != null) return country;
+        if (Country_Set.CountriesByNumeric.TryGetValue(numericISO, out var country) && country != null) return country;
         return Country_Set.NONE;
     }
 }

@@ -20,7 +20,7 @@ public static class FiscalControlVersionID_Extensions
 	{
 		return versionID switch
 		{
-			FiscalControlVersionID.Desactivado => false,
+			FiscalControlVersionID.NONE => false,
 			_ => true
 		};
 	}

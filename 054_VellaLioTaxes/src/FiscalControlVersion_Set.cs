@@ -15,7 +15,7 @@ public class FiscalControlVersion_Set
 	public static FiscalControlVersion NOCONTROL_1_0 =
 		new()
 		{
-			ID = FiscalControlVersionID.Desactivado,
+			ID = FiscalControlVersionID.NONE,
 			FiscalControlID = FiscalControlID.NONE,
 			Version = "1.0",
 			EndOfValidity = new DateOnly(2100, 1, 1),
@@ -37,7 +37,7 @@ public class FiscalControlVersion_Set
 	public static FiscalControlVersion VERIFACTU_1_0 =
 		new()
 		{
-			ID = FiscalControlVersionID.E_VERIFACTU_1_0,
+			ID = FiscalControlVersionID.VERIFACTU_1_0,
 			FiscalControlID = FiscalControlID.VERIFACTU,
 			Version = "1.0",
 			EndOfValidity = new DateOnly(2100, 1, 1),
@@ -49,7 +49,7 @@ public class FiscalControlVersion_Set
 			LineDiscount_Decimals = 8,
 			LineTotal_Decimals = 8,
 			InvoiceNumberRules = InvoiceNumberRules_Set.SPAIN,
-			SellerInfoValidator = VeriFactuValidator.ValidateSellerInfo,
+			SellerInfoValidator = SellerInfoExt.Validate,
 			ValidCertificateTypes =
 			[
 				CertificateType.CompanySeal,
@@ -90,7 +90,7 @@ public class FiscalControlVersion_Set
 	public static FiscalControlVersion TBAI_ARABA_1_2_2 =
 		new()
 		{
-			ID = FiscalControlVersionID.F_TBAI_ARABA_1_2_2,
+			ID = FiscalControlVersionID.TBAI_ARABA_1_2_2,
 			FiscalControlID = FiscalControlID.TBAI_ARABA,
 			Version = "1.2.2",
 			EndOfValidity = new DateOnly(2100, 1, 1),
@@ -144,7 +144,7 @@ public class FiscalControlVersion_Set
 	public static FiscalControlVersion TBAI_BIZKAIA_1_2_2 =
 		new()
 		{
-			ID = FiscalControlVersionID.G_TBAI_BIZKAIA_1_2_2,
+			ID = FiscalControlVersionID.TBAI_BIZKAIA_1_2_2,
 			FiscalControlID = FiscalControlID.TBAI_BIZKAIA,
 			Version = "1.2.2",
 			EndOfValidity = new DateOnly(2100, 1, 1),
@@ -156,7 +156,7 @@ public class FiscalControlVersion_Set
 			LineDiscount_Decimals = 8,
 			LineTotal_Decimals = 8,
 			InvoiceNumberRules = InvoiceNumberRules_Set.TICKETBAI,
-			SellerInfoValidator = TicketBaiValidator.ValidateSellerInfo_Bizkaia,
+			SellerInfoValidator = FunctionExtensions.ValidateAgentIxverentorIdentification,
 			ValidCertificateTypes =
 			[
 				CertificateType.Device,
@@ -198,7 +198,7 @@ public class FiscalControlVersion_Set
 	public static FiscalControlVersion TBAI_GIPUZKOA_1_2_2 =
 		new()
 		{
-			ID = FiscalControlVersionID.H_TBAI_GIPUZKOA_1_2_2,
+			ID = FiscalControlVersionID.TBAI_GIPUZKOA_1_2_2,
 			FiscalControlID = FiscalControlID.TBAI_GIPUZKOA,
 			Version = "1.2.2",
 			EndOfValidity = new DateOnly(2100, 1, 1),

@@ -5,7 +5,7 @@ using VellaLio.Taxes.ES;
 using VellaLio.Taxes.Shared;
 using VellaLio.Taxes.Shared.DTOs;
 using static VellaLio.Taxes.Resources;
-using static VellaLio.Taxes.TaxSystem;
+using VellaLio.Taxes.TaxSystem;
 
 namespace VellaLio.Taxes;
 
@@ -204,7 +204,7 @@ public class FiscalDocument
 
 	    foreach (FiscalDocumentLine line in SortedLines)
 	    {
-	        line.UpdateTaxModeID(this, forcedModo);
+	        line.SetEffectiveAndInfoValues(this, forcedModo);
 
 	        if (cambiaSigno(line.RealQuantity, line.InfoGrossLineTotalAmount))
 	        {
@@ -257,7 +257,7 @@ public class FiscalDocument
 
 	    foreach (FiscalDocumentLine line in SortedLines)
 	    {
-	        line.UpdateFiscalCalculatedValues(this);
+	        line.SetFiscalLineValues(this);
 
 	        if (cambiaSigno(line.RealQuantity, line.FiscalGrossLineTotalAmount))
 	        {
@@ -350,7 +350,7 @@ public class FiscalDocument
 	            {
 	                lineToAdjust.PropGeneralSupplement += difference;
 	            }
-	            lineToAdjust.UpdateFiscalCalculatedValues(this);
+	            lineToAdjust.SetFiscalLineValues(this);
 
 	            actualFiscalTotal = SortedLines.Select(l => l.FiscalNetLineTotalAmount).Sum();
 	            roundedFiscalTotal = Math.Round(roundedTotalLines - actualFiscalTotal, FiscalControlConfig.Tax_Decimals);
@@ -430,11 +430,10 @@ public class FiscalDocument
 	        FiscalLines.TryGetValue(transferDocLine.LineID, out FiscalDocumentLine line);
 	        if (line == null)
 	        {
-	            line = new FiscalDocumentLine();
-	            line.LineID = transferDocLine.LineID;
+	            line = new FiscalDocumentLine { LineID = transferDocLine.LineID };
 	            FiscalLines.Add(transferDocLine.LineID, line);
 	        }
-	        line.UpdateFromTransferDocLineData(transferDocLine);
+	        line.BuildFields(transferDocLine);
 	    }
 
 	    foreach (FiscalDocumentLine fisDocLin in FiscalLines.Values.ToArray())
@@ -580,28 +579,28 @@ public class FiscalDocument
 	{
 	    sb.AppendLine($"{LineMarginSpaces}TS:{TaxID}::{taxRegime}:{taxRegime.UserDescription()}:");
 
-	    List<TaxBreakdownItem> BreakdownItemFilterSE = BreakdownItemsFiltered(TipoOperacionIvaID.SE, taxRegime);
+	    List<TaxBreakdownItem> BreakdownItemFilterSE = BreakdownItemsFiltered(TipoOperacionIvaID.SujetaNoExenta, taxRegime);
 	    if (BreakdownItemFilterSE.Count > 0)
 	    {
 	        sb.AppendLine($"{LineMarginSpaces} :");
 	        BreakdownItemFilterSE.ForEach((TaxBreakdownItem c) => sb.AppendLine(c.ToString(LineMargin, ProductServiceBreakdown)));
 	    }
 
-	    List<TaxBreakdownItem> BreakdownItemFilterSI = BreakdownItemsFiltered(TipoOperacionIvaID.SI, taxRegime);
+	    List<TaxBreakdownItem> BreakdownItemFilterSI = BreakdownItemsFiltered(TipoOperacionIvaID.SujetaNoExentaInversionSujetoPasivo, taxRegime);
 	    if (BreakdownItemFilterSI.Count > 0)
 	    {
 	        sb.AppendLine($"{LineMarginSpaces} : ");
 	        BreakdownItemFilterSI.ForEach((TaxBreakdownItem c) => sb.AppendLine(c.ToString(LineMargin, ProductServiceBreakdown)));
 	    }
 
-	    List<TaxBreakdownItem> BreakdownItemFilterE= BreakdownItemsFiltered(TipoOperacionIvaID.E, taxRegime);
+	    List<TaxBreakdownItem> BreakdownItemFilterE= BreakdownItemsFiltered(TipoOperacionIvaID.SujetaExenta, taxRegime);
 	    if (BreakdownItemFilterE.Count > 0)
 	    {
 	        sb.AppendLine(LineMarginSpaces + " :");
 	        BreakdownItemFilterE.ForEach((TaxBreakdownItem c) => sb.AppendLine(c.ToString(LineMargin, ProductServiceBreakdown)));
 	    }
 
-	    List<TaxBreakdownItem> BreakdownItemFilterNS = BreakdownItemsFiltered(TipoOperacionIvaID.NS, taxRegime);
+	    List<TaxBreakdownItem> BreakdownItemFilterNS = BreakdownItemsFiltered(TipoOperacionIvaID.NoSujeta, taxRegime);
 	    if (BreakdownItemFilterNS.Count > 0)
 	    {
 	        sb.AppendLine($"{LineMarginSpaces} :");

@@ -114,4 +114,19 @@ public static class Resources
 
     public static Message Error_NIF_control => Message.NewUserError( "HD.1.1.11.R", "El dígito de control del NIF no coincide con el cálculo" );
 
+    // Members that 054's files name and this class lacked (added from their use).
+    public static string Error_TaxRegistryListContext_SaveChanges => "SysData.TaxRegistryList.SaveChanges";
+
+    public static string TaxEngineErrorExcepcion => "SysData.TaxEngine.Exception";
+
+    /// <summary>Prefix of the XAdES signature element of a signed event record (see VerifactuFirma.DsPrefix).</summary>
+    public static string vRegEventoFacturacion_0_1_0_EsquemaXAdES_X509 => "ds";
+
+    public static string Country_ES => "España";
+    public static string Country_ES_ARABA => "Araba/Álava";
+    public static string Country_ES_BIZKAIA => "Bizkaia";
+    public static string Country_ES_GIPUZKOA => "Gipuzkoa";
+    public static string Country_ES_NAVARRA => "Navarra";
+    public static string Country_AD => "Andorra";
+    public static string Country_OTROS => "Otros países";
 }

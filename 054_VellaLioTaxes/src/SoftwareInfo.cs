@@ -63,16 +63,16 @@ public class SoftwareInfo
 
         switch (taxRegionID)
         {
-            case TaxRegionID.ARABA:
+            case TaxRegionID.FORAL_ARABA:
                 return (SoftwareName, TicketBaiSoftwareLicenseTestAraba);
-            case TaxRegionID.BIZKAIA:
+            case TaxRegionID.FORAL_BIZKAIA:
                 if (TicketBaiSoftwareLicenseTestBizkaia == TicketBaiLicenses.NoUsar)
                 {
                     return (TicketBaiLicenses.TicketBaiBizkaiaSoftwareNameConst, TicketBaiLicenses.NoUsar);
                 }
 
                 return (SoftwareName, TicketBaiSoftwareLicenseTestBizkaia);
-            case TaxRegionID.GIPUZKOA:
+            case TaxRegionID.FORAL_GIPUZKOA:
                 return (SoftwareName, TicketBaiSoftwareLicenseTestGipuzkoa);
             default:
                 return ("", ""); // We should never reach this point             

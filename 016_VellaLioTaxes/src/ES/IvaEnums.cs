@@ -16,6 +16,22 @@ namespace VellaLio.Taxes.ES
 		T1002_NoSujetaRL = 1002,
 		T1003_NoSujetaVT = 1003,
 		T1004_NoSujetaIE = 1004,
+		// Members the tax model (054) names, from its newer version.
+		Sujeto,
+		NoSujeto,
+		OPERACIONES_SUJETAS_P_REP_DINV,
+		OPERACIONES_EN_RE,
+		OPERACIONES_EXENTAS_ART_21,
+		OPERACIONES_EXENTAS_ART_22,
+		OPERACIONES_EXENTAS_ART_23_24,
+		OPERACIONES_EXENTAS_ART_25,
+		OPERACIONES_EXENTAS_DONDE_CORRESPONDA,
+		OPERACIONES_NO_SUJETAS_LOC_REGLAS,
+		OPERACIONES_DESTINO_CANARIAS,
+		OPERACIONES_DESTINO_CEUTA,
+		OPERACIONES_DESTINO_MELILLA,
+		OPERACIONES_EXENTAS_ART_20,
+		OPERACIONES_NO_SUJETAS_ART_7_14,
 	}
 
 	public enum RegimenIvaID
@@ -39,6 +55,29 @@ namespace VellaLio.Taxes.ES
 		T51_OperacionesEnRecargoDeEquivalencia = 51,
 		T52_OperacionesEnRegimenSimplificado = 52,
 		T53_NoEsEmpresarioProfesional = 53,
+		// Members the tax model (054) names, from its newer version.
+		Desconocido,
+		Impuesto_Sustituido,
+		OroInversion_DocFacturacion,
+		Prestacion_Servicios_Restauracion_Bebidas_REBU,
+		RegimenCriterioCajaIVA,
+		RegimenOrdenadoBienesUsados,
+		RegimenOrdenadoObjetosOro,
+		RegimenCriterioCaja,
+		IGIC_IPSI,
+		ActividadesAgrenasPesca,
+		RecargoEquivalencia,
+		RegimenGeneral,
+		RegimenOrdenadoObjetosArte,
+		RegimenOrdenadoObjetosColeccion,
+		RegimenOrdenadoObjetosAntiguedad,
+		RegimenOrdenadoAgenciasViaje,
+		RegimenOrdenadoSegundaManoAutos,
+		RegimenOrdenadoSegundaManoMotos,
+		RegimenOrdenadoSegundaManoBarco,
+		RegimenOrdenadoSegundaManoAvion,
+		RegimenOrdenadoSegundaManoBienesInmuebles,
+		RegimenModificacionAlteracionBienes,
 	}
 
 	public enum TipoOperacionIvaID

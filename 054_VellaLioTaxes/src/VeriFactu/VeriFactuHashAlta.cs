@@ -58,7 +58,7 @@ public class VeriFactuHashAlta : VeriFactuHash
         var hash =
             new VeriFactuHashAlta
             {
-                IDEmisorFactura = VellaLio.Taxes.Shared.XmlUtils.GetInnertextByTagName(xmlDoc, "IDEmisorFactura"),
+                IDEmisorFactura = XmlUtils.GetInnertextByTagName(xmlDoc, "IDEmisorFactura"),
                 NumSerieFactura = XmlUtils.GetInnertextByTagName(xmlDoc, "NumSerieFactura"),
                 FechaExpedicionFactura = XmlUtils.GetInnertextByTagName(xmlDoc, "FechaExpedicionFactura"),
                 TipoFactura = XmlUtils.GetInnertextByTagName(xmlDoc, "TipoFactura"),

@@ -166,7 +166,7 @@ public static class X509Certificate2Extensions
             return new ResultBuilder().Add(ErrorNotAfter);
         }
 
-        return Result.OK;
+        return Result.OK_static;
     }
 
     /// <summary>
@@ -201,7 +201,7 @@ public static class X509Certificate2Extensions
             bool buildResult = chain.Build(certificate);
             if (chain.ChainStatus.Length == 0)
             {
-                return Result.OK;
+                return Result.OK_static;
             }
             var resultBuilder = new ResultBuilder();
             foreach (var status in chain.ChainStatus)

@@ -18,6 +18,9 @@ namespace VellaLio.Taxes.Xades;
 /// </summary>
 public static class XadesUtils
 {
+    /// <summary>Digest method of the signature references (SHA-256), named by VerifactuFirma.</summary>
+    public const string XMLSIGN_SHA256_URI = SignedXml.XmlDsigSHA256Url;
+
         /// <summary>
         /// Convierte un número de serie en hexadecimal a BigInt, para el elemento en el KeyInfo
         /// </summary>
