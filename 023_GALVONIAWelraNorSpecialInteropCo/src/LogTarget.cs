@@ -5,5 +5,10 @@ namespace GALVONIA.WelraNor.Special.Interop.CommonObject
         CCW,
         OCX,
         WelraNor,
+        // the names the comm server's log rules and the clients' log targets use
+        CommClassicComWrapper = CCW,
+        CommOcx = OCX,
+        CommWelraNor = WelraNor,
+        OMDRV = WelraNor,
     }
 }

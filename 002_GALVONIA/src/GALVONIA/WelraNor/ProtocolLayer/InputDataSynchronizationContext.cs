@@ -29,7 +29,7 @@ namespace GALVONIA.WelraNor.ProtocolLayer
             _thread.Start();
         }
 
-        public void PostTelegram(TelegramReceivedCallback callback, ITelegram telegram)
+        public void PostTelegram(TelegramReceivedCallback callback, ITelegramType0 telegram)
         {
             Post(delegate { callback(telegram); });
         }

@@ -1,7 +1,6 @@
 using System.Collections.Generic;
 using GALVONIA.WelraNor.ProtocolLayer.Compression;
 using GALVONIA.WelraNor.Utils;
-using GALVONIA.WelraNor.Utils.Exceptions;
 using GALVONIA.WelraNor.Utils.Hermes;
 using GALVONIA.WelraNor.Utils.Logging;
 

@@ -570,9 +570,10 @@ namespace GALVONIA.WelraNor.ProtocolLayer
 				{
 					List<KeyValuePair<int, int>> recheckList;
 
+					KeyValuePair<int, ICompressibleTelegram> kvpItem;
 					do
 					{
-						var kvpItem = sentTelegrams.Dequeue();
+						kvpItem = sentTelegrams.Dequeue();
 						logger.Debug("ProtocolFramer20Rubicon: Telegram with Sequence No " + kvpItem.Key + " has been ACKed, Telegram has been removed");
 
                         recheckList = new List<KeyValuePair<int, int>>();

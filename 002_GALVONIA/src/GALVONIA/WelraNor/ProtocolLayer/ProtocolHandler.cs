@@ -9,11 +9,11 @@ using System.Collections.Generic;
 
 namespace GALVONIA.WelraNor.ProtocolLayer
 {
-    public delegate void ReceivedTelegram_Delegate(ReceivedTelegram_EventArgs e);
+    internal delegate void ReceivedTelegram_Delegate(ReceivedTelegram_EventArgs e);
     public delegate void Connected_Delegate(EventArgs e);
-    public delegate void Connecting_Delegate(ConnectingEventArgs e);
+    internal delegate void Connecting_Delegate(ConnectingEventArgs e);
     public delegate void Disconnecting_Delegate(EventArgs e);
-    public delegate void ErrorProvider_Delegate(ErrorProviderEventArgs e);
+    internal delegate void ErrorProvider_Delegate(ErrorProviderEventArgs e);
 
     internal class ProtocolHandler: IProtocolHandler, IDisposable, ITelegramSenderRepository
     {

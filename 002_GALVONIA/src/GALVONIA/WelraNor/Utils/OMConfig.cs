@@ -1,6 +1,5 @@
 using System;
 using System.Net;
-using GALVONIA.WelraNor.Special.Interop.CommonObjects;
 using GALVONIA.Utils;
 
 namespace GALVONIA.WelraNor.Utils

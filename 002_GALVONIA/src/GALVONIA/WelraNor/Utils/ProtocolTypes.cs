@@ -7,7 +7,7 @@ using System.Collections.Generic;
 namespace GALVONIA.WelraNor.Utils
 {
     /// <summary>One command of a telegram: its raw bytes.</summary>
-    interface ICommand
+    interface ICommand : GALVONIA.WelraNor.Serialization.ISerialization
     {
         bool Sensitive { get; set; }
         byte[] RawData { get; set; }
@@ -89,12 +89,6 @@ namespace GALVONIA.WelraNor.Utils
         CRC,
     }
 
-    enum NakReason : byte
-    {
-        SAME_TEL_NR = 0x01,
-        WAIT_FOR_POWER_ON = 0x02,
-    }
-
     enum ConnectingState
     {
         TryBaudrate,
@@ -151,7 +145,7 @@ namespace GALVONIA.WelraNor.Utils
         event EventHandler<ErrorProviderEventArgs> ErrorProvider;
     }
 
-    delegate void TelegramReceivedCallback(ITelegram telegram);
+    delegate void TelegramReceivedCallback(ITelegramType0 telegram);
     delegate void CommandBlocksReceivedCallback(int sourceId, IEnumerable<Hermes.RawCommandBlock> blocks);
 
     /// <summary>
@@ -161,7 +155,7 @@ namespace GALVONIA.WelraNor.Utils
     interface IInputDataSynchronizationContext : IDisposable
     {
         event EventHandler<ErrorProviderEventArgs> ErrorProvider;
-        void PostTelegram(TelegramReceivedCallback callback, ITelegram telegram);
+        void PostTelegram(TelegramReceivedCallback callback, ITelegramType0 telegram);
         void PostCommandBlocks(CommandBlocksReceivedCallback callback, int sourceId, IEnumerable<Hermes.RawCommandBlock> blocks);
     }
 }

@@ -3,7 +3,7 @@ using System.Collections;
 using System.Collections.Generic;
 using System.Threading;
 using GALVONIA.WelraNor.ProtocolLayer;
-using GALVONIA.WelraNor.ProtocolLayer.TelegramType0;
+using static GALVONIA.WelraNor.ProtocolLayer.TelegramType0;
 using GALVONIA.WelraNor.Utils;
 using GALVONIA.WelraNor.Utils.Logging;
 using GALVONIA.Utils;

@@ -1,7 +1,7 @@
 using System.Runtime.CompilerServices;
 using System.Threading;
 using GALVONIA.WelraNor.ProtocolLayer;
-using GALVONIA.WelraNor.ProtocolLayer.TelegramType0;
+using static GALVONIA.WelraNor.ProtocolLayer.TelegramType0;
 using GALVONIA.WelraNor.Utils;
 using GALVONIA.WelraNor.Utils.Logging;
 

@@ -2,7 +2,6 @@ using System;
 using System.Collections;
 using System.Windows.Forms;
 
-using GALVONIA.WelraNor.Special.Interop.CommonObjects;
 using GALVONIA.Utils.Statistics;
 using GALVONIA.WelraNor.ProtocolLayer.Compression;
 using GALVONIA.WelraNor.Utils;

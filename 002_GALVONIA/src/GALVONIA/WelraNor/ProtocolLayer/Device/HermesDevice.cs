@@ -113,8 +113,8 @@ namespace GALVONIA.WelraNor.ProtocolLayer.Device
                         List<byte> complDataList = new List<byte>(dummy.Length + 1); //this list will hold decompressed data + first databyte with dictionary-, compressed data- and endOftele bits
                         complDataList.Add(firstByte);
                         complDataList.AddRange(dummy);
-                        ICommandList comlist = this.ProtocolFactory.CreateCommandList();
-                        ICommand newCommand = this.ProtocolFactory.CreateCommand(complDataList);
+                        ICommandList comlist = ProtocolFactory.CreateCommandList();
+                        ICommand newCommand = ProtocolFactory.CreateCommand(complDataList);
                         comlist.Add(newCommand);
 
                         tele.Data = comlist;

@@ -9,10 +9,10 @@ namespace GALVONIA.WelraNor.ProtocolLayer.Device
         {
         }
 
-		protected override DeviceBase.NakAction GetActionForNak(DeviceBase.NakReason reason)
+		protected override DeviceBase.NakAction GetActionForNak(NakReason reason)
         {
             DeviceBase.NakAction nakAction;
-            if ((reason == DeviceBase.NakReason.SAME_TEL_NR) || (reason == DeviceBase.NakReason.WAIT_FOR_POWER_ON))
+            if ((reason == NakReason.SAME_TEL_NR) || (reason == NakReason.WAIT_FOR_POWER_ON))
             {
                 nakAction = DeviceBase.NakAction.DROP;
             }

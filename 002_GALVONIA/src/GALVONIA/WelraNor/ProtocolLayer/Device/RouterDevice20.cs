@@ -117,7 +117,7 @@ namespace GALVONIA.WelraNor.ProtocolLayer.Device
                     _logger.Info("RouterDevice20.HandleRepeateTimeout GET_BASE_STATIONS_SNR on " + this.ProtocolFramer.SerialPort.BaudRate.ToString() + "baud");
 
                     CompressibleTelegram tele = new CompressibleTelegram(0, Type0_Instruction.ROUTER_CMD_INSTR);
-                    tele.Data.Add(this.ProtocolFactory.CreateCommand(data));
+                    tele.Data.Add(ProtocolFactory.CreateCommand(data));
                     tele.TelegramNumber = ++_telegramNumber;
                     tele.CheckSumCalculator = CrcCheckSumCalculator.Instance;
                     this.ProtocolFramer.SendTelegram(tele, 0);
@@ -232,7 +232,7 @@ namespace GALVONIA.WelraNor.ProtocolLayer.Device
 
                             byte[] resetData = new byte[1];
                             CompressibleTelegram resetTele = new CompressibleTelegram(this.SerialNumber, Type0_Instruction.ROUTER_CMD_INSTR);
-                            resetTele.Data.Add(this.ProtocolFactory.CreateCommand(resetData));
+                            resetTele.Data.Add(ProtocolFactory.CreateCommand(resetData));
                             resetTele.TelegramNumber = ++_telegramNumber;
                             _xmtRouterInstructionReceived = true;
                             resetTele.CheckSumCalculator = CrcCheckSumCalculator.Instance;
@@ -260,7 +260,7 @@ namespace GALVONIA.WelraNor.ProtocolLayer.Device
 
                                 byte[] resetData = new byte[1];
                                 CompressibleTelegram resetTele = new CompressibleTelegram(this.SerialNumber, Type0_Instruction.ROUTER_CMD_INSTR);
-                                resetTele.Data.Add(this.ProtocolFactory.CreateCommand(resetData));
+                                resetTele.Data.Add(ProtocolFactory.CreateCommand(resetData));
                                 resetTele.TelegramNumber = ++_telegramNumber;
                                 resetTele.CheckSumCalculator = CrcCheckSumCalculator.Instance;
                                 this.ProtocolFramer.SendTelegram(resetTele, 0);
@@ -330,10 +330,10 @@ namespace GALVONIA.WelraNor.ProtocolLayer.Device
             return false;
         }
 
-		protected override DeviceBase.NakAction GetActionForNak(DeviceBase.NakReason reason)
+		protected override DeviceBase.NakAction GetActionForNak(NakReason reason)
         {
             DeviceBase.NakAction nakAction;
-            if ((reason == DeviceBase.NakReason.SAME_TEL_NR) || (reason == DeviceBase.NakReason.WAIT_FOR_POWER_ON))
+            if ((reason == NakReason.SAME_TEL_NR) || (reason == NakReason.WAIT_FOR_POWER_ON))
             {
                 nakAction = DeviceBase.NakAction.DROP;
             }
