@@ -8,7 +8,6 @@ using System.IO;
 using GALVONIA.WelraNor.CMC.HTTPd;
 using System.Xml;
 using GALVONIA.WelraNor.CMC.REST;
-using System.Web;
 using System.Runtime.Remoting.Messaging;
 using GALVONIA.WelraNor.CMC.HTTPd.Connection;
 using System.Net.Sockets;
@@ -19,7 +18,6 @@ using GALVONIA.WelraNor.CMC.MIME;
 using GALVONIA.WelraNor.Utils.Hermes;
 using System.Collections;
 using GALVONIA.WelraNor.Devices.Classic.Commands;
-using IMediaDevice = GALVONIA.WelraNor.Devices.IMediaDevice;
 using SolDevice = GALVONIA.WelraNor.Devices.Hermes.SolDevice;
 using GALVONIA.WelraNor.Devices;
 

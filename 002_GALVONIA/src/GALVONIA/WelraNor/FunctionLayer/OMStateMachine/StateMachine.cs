@@ -81,7 +81,7 @@ namespace GALVONIA.WelraNor.FunctionLayer.OMStateMachine
             }
         }
 
-        private IOMState BuildInitialState(IDevice device, IStateContext context)
+        private IOMState BuildInitialState(IDevice device, GALVONIA.State.GenericStateMachine.IStateContext context)
         {
             switch (device.DeviceType)
             {

@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using GALVONIA.WelraNor.Devices.Galvonia7;
-using GALVONIA.WelraNor.Hermes.Devices;
 using GALVONIA.WelraNor.Hermes.Commands;
 using GALVONIA.WelraNor.Exceptions;
 using GALVONIA.WelraNor.Hermes.Cryptography.Crypto;

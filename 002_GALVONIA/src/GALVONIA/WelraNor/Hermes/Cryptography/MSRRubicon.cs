@@ -1,6 +1,5 @@
 using System;
 using System.Collections.Generic;
-using GALVONIA.WelraNor.Hermes.Devices;
 using GALVONIA.WelraNor.Devices.Galvonia7;
 using GALVONIA.WelraNor.Hermes.Commands;
 using GALVONIA.WelraNor.Exceptions;

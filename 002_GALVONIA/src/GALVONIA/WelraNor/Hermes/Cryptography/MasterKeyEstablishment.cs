@@ -6,7 +6,6 @@ using System.Security.Cryptography;
 using GALVONIA.WelraNor.Hermes.Cryptography.Crypto;
 using GALVONIA.WelraNor.Devices.Galvonia7;
 using GALVONIA.WelraNor.Devices;
-using GALVONIA.WelraNor.Hermes.Devices;
 
 namespace GALVONIA.WelraNor.Hermes.Cryptography
 {

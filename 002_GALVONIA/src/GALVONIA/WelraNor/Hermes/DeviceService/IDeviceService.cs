@@ -25,7 +25,7 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
             get;
         }
 
-        Hitag.IHitag Hitag
+        Hermes.Hitag.IHitag Hitag
         {
             get;
         }

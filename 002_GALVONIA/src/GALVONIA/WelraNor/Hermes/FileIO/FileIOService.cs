@@ -6,7 +6,7 @@ using GALVONIA.WelraNor.Hermes.Commands;
 using System.Drawing;
 using GALVONIA.WelraNor.Devices.Hermes;
 using GALVONIA.WelraNor.OmDevice;
-using HermesManager = GALVONIA.WelraNor.OmDevice.HermesManager;
+using HermesManager = GALVONIA.WelraNor.HermesManager;
 using System.IO;
 using CommandBlock = GALVONIA.WelraNor.Hermes.Commands.CommandBlock;
 

@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using System.Drawing;
-using GALVONIA.WelraNor.Commands;
 using Image = GALVONIA.WelraNor.Hermes.Resources.Image;
 using GALVONIA.WelraNor.Serialization;
 using System.Xml;

@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using GALVONIA.WelraNor.Serialization;
-using GALVONIA.WelraNor.Commands;
 using GALVONIA.WelraNor.Hermes.Resources;
 using GALVONIA.WelraNor.Hermes.Commands;
 using GALVONIA.WelraNor.Utils;

@@ -121,7 +121,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
             }
         }
 
-        internal override void ExecuteEvent(ICommandBlock data, HermesFrontendEvent eventType)
+        internal override void ExecuteEvent(Commands.ICommandBlock data, HermesFrontendEvent eventType)
         {
             // widget doesn't accept any event
         }

@@ -2,7 +2,7 @@ using RestSharp;
 
 namespace GALVONIA.WelraNor.Hermes.Cryptography.RubiconMasterKeyEstablishment
 {
-    internal class DigestAuthenticator : IAuthenticator
+    internal class DigestAuthenticator : RestSharp.Authenticators.IAuthenticator
     {
         private readonly string _user;
         private readonly string _pass;
