@@ -1,7 +1,6 @@
 // Namespaces the files name in using directives but take no type from (their other contents are not in the
 // files). Declaring them lets those using directives stand unchanged; they hold nothing.
 namespace GALVONIA.Asserts { }
-namespace GALVONIA.Hermes.Basic { }
 namespace GALVONIA.Utils.Diagnostics { }
 namespace GALVONIA.WelraNor.CMC.HTTPd.Assembly { }
 namespace GALVONIA.WelraNor.CMC.HTTPd.Connection { }

@@ -1,5 +1,7 @@
 // The generic state machine the classic handhelds' function layer builds on (OMDeviceAppContextImpl,
 // OMStateImpl, StateMachine), written from those callers: no file of the part holds it.
+using System;
+
 namespace GALVONIA.State
 {
 }
@@ -28,6 +30,9 @@ namespace GALVONIA.State.GenericStateMachine
     {
         private IStateContext _context;
 
+        /// <summary>Raised when the state is entered (becomes the context's current state).</summary>
+        public event EventHandler Load;
+
         public IStateContext Context
         {
             get { return _context; }
@@ -36,6 +41,9 @@ namespace GALVONIA.State.GenericStateMachine
 
         public virtual void Enter()
         {
+            EventHandler handler = Load;
+            if (handler != null)
+                handler(this, EventArgs.Empty);
         }
 
         public virtual void Leave()

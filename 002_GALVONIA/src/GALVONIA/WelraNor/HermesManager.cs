@@ -10,7 +10,7 @@ namespace GALVONIA.WelraNor
 {
     class HermesManager
     {
-        private static Logger _logger = LogManager.GetLogger(typeof(GALVONIA.WelraNor.Hermes.HermesManager).ToString());
+        private static Logger _logger = LogManager.GetLogger(typeof(HermesManager).ToString());
 
         private IDeviceRepository _devRepo;
 

@@ -567,7 +567,7 @@ namespace GALVONIA.WelraNor.Hermes
             //WriteHeader
             WriteHeader(writer);
 
-            byte[] buff = HermesCommandBuilder.CreateCMDBlock(ServiceType, 0, f.CreateCmd).RawData;
+            byte[] buff = HermesCommandBuilder.CreateCMDBlock(ServiceType, 0, (ICommand)f.CreateCmd).RawData;
             writer.Write(buff, 0, buff.Length);
 
             buff = f.GetCommands(false).RawData;
@@ -649,7 +649,7 @@ namespace GALVONIA.WelraNor.Hermes
             _lastParsedForm = null;
             parseErrors = String.Empty;
 
-            IList<ICommandBlock> cmdBlocks = CommandBlock.BuildCmdBlocks(data, index);
+            IList<ICommandBlock> cmdBlocks = new List<ICommandBlock>(CommandBlock.BuildCmdBlocks(data, index));
 
             foreach (ICommandBlock block in cmdBlocks)
             {

@@ -12,7 +12,7 @@ using GALVONIA.WelraNor.Utils.Hermes;
 namespace GALVONIA.WelraNor.Hermes
 {
     /// <summary>The Hermes device's front end: its forms and the commands that build them.</summary>
-    internal interface IFrontend : IWidgetContainer, IDisposable
+    internal interface IFrontend : IWidgetContainer, IHermesService
     {
         IHermes Commands { get; }
         IDictionary<string, Form> Forms { get; }

@@ -22,7 +22,7 @@ namespace GALVONIA.WelraNor.Hermes {
          }
       }
 
-      internal class LoggingService : ServiceBase, ILogging {
+      internal partial class LoggingService : ServiceBase, ILogging {
          private List<byte> _buffer = new List<byte>();
 
          public LoggingService(IHermesDevice target)

@@ -78,7 +78,7 @@ namespace GALVONIA.WelraNor.Hermes {
          public const int MAX_MESSAGE_SEND_SIZE = 0xE5;
 
          private void SendCommand(List<byte> data, int targetId) {
-            Device.Commands.AddCMDBlock(HermesService.MAINTENANCE, targetId, false, ProtocolFactory.CreateCommand(data));
+            Device.Commands.AddCMDBlock((int)HermesService.MAINTENANCE, targetId, false, ProtocolFactory.CreateCommand(data));
          }
          #region IMaintService Members
          public void StartUpdateDownload() {

@@ -183,6 +183,14 @@ namespace GALVONIA.WelraNor.ProtocolLayer
 			/// Ask for channel number
 			/// </summary>
 			GET_CHANNEL_NR = 0x83,
+			/// <summary>
+			/// Ask for the router's status (value not in the files)
+			/// </summary>
+			GET_ROUTER_STATUS = 0x84,
+			/// <summary>
+			/// Switch the router to client mode (value not in the files)
+			/// </summary>
+			SET_MODE_CLIENT = 0x02,
 		};
 
 

@@ -25,7 +25,7 @@ namespace GALVONIA.WelraNor.Utils
         void Insert(int index, ICommand value);
         void Remove(ICommand value);
         int? MaxDataSize { get; }
-        bool IsModified { get; }
+        bool IsModified { get; set; }
     }
 
     interface ITelegram

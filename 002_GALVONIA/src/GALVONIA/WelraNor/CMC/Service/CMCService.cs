@@ -285,7 +285,7 @@ namespace GALVONIA.WelraNor.CMC.Service
 
             cbCalibStart = new RawCommandBlock(15, 2, false, calibStartData);
 
-            HermesCommProxy.InjectCommandBlocksForDevice(snr, cbCalibStart);
+            HermesCommProxy.InjectCommandBlocksForDevice(snr, new[] { cbCalibStart });
 
             return new RESTResponse(HttpStatusCode.NoContent);
         }

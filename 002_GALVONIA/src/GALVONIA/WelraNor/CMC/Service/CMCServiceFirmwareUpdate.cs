@@ -280,7 +280,7 @@ namespace GALVONIA.WelraNor.CMC.Service
                 }
                 else if (cmd.ServiceId == 0x01 && cmd.Address == 0x07 && cmd.Data[0] == 0x21) // DRV_MESSAGE_TYPE_FILE, DRV_FILE_MESSAGE_TYPE_GET_UPGRADE_LOG_RESPONSE
                 {
-                    int logsz = cmd.Data.Length > 3 ? Math.Min((int)cmd.Data[2], cmd.Data.Length - 3) : 0;
+                    int logsz = cmd.Data.Count > 3 ? Math.Min((int)cmd.Data[2], cmd.Data.Count - 3) : 0;
                     List<byte> ba = new List<byte>(cmd.Data);
                     string log;
                     log = logsz > 0 ? Encoding.UTF8.GetString(ba.ToArray(), 3, logsz).Trim() : string.Empty;

@@ -167,7 +167,7 @@ namespace GALVONIA.WelraNor.Devices.Hermes
 				{
 					GALVONIA.WelraNor.Hermes.Commands.ICommandBlock blockCommands = (GALVONIA.WelraNor.Hermes.Commands.ICommandBlock)cmd;
 
-					foreach (var s_cmd in blockCommands.Commands)
+					foreach (ICommand s_cmd in blockCommands.Commands)
 					{
 						RawCommandBlock b = new RawCommandBlock(blockCommands.ServiceByVal, blockCommands.ID, blockCommands.Sensitive, s_cmd.RawData);
 						res.Add(b);

@@ -314,7 +314,7 @@ namespace GALVONIA.WelraNor.Devices.Hermes
                 throw new ArgumentNullException("data");
             }
 
-            if (powerOnData.DeviceType != GALVONIADeviceType.SOL)
+            if (powerOnData.DeviceType != HermesDeviceType.SOL)
             {
                 throw new InvalidOperationException("A SOL device can only handle SOL powerOn information.");
             }
@@ -388,9 +388,9 @@ namespace GALVONIA.WelraNor.Devices.Hermes
             //these must be the first two commands (required by firmware)
             if (Commands.CommandList != null)
                 Commands.CommandList.Clear();
-            Commands.AddCMDBlock(priority: 0, minInterval: 0, repeatable: false, commands: ProtocolFactory.CreateCommand(_pwOnData.BuildStartSessionCommand()));
+            Commands.AddCMDBlock((int)HermesService.DEVICE, 0, ProtocolFactory.CreateCommand(_pwOnData.BuildStartSessionCommand()));
             if (_pwOnData.Version >= new Version(1, 8))
-                Commands.AddCMDBlock(priority: 2, minInterval: 0, repeatable: false, commands: ProtocolFactory.CreateCommand(BuildSetConfigCommand()));
+                Commands.AddCMDBlock((int)HermesService.DEVICE, 0, ProtocolFactory.CreateCommand(BuildSetConfigCommand()));
 
             _logger.Info("ReceivedPowerOnOverride end" +
              " callingThread=" + System.Threading.Thread.CurrentThread.ManagedThreadId + "/" + System.Threading.Thread.CurrentThread.Name);

@@ -222,7 +222,7 @@ namespace GALVONIA.WelraNor.Hermes.Android
 			{
 				List<ICommandBlock> result = new List<ICommandBlock>(1);
 				foreach (ICommand c in _commands)
-					result.Add(HermesCommandBuilder.CreateCMDBlock(HermesService.ANDROID, 0, c));
+					result.Add((ICommandBlock)HermesCommandBuilder.CreateCMDBlock(HermesService.ANDROID, 0, c));
 				_commands.Clear();
 				return result;
 			}
@@ -433,7 +433,7 @@ namespace GALVONIA.WelraNor.Hermes.Android
 			_packageListDelegate = handler;
 
 			_packageListData = new List<byte>();
-			_packageListFile = Device.FileIO.OpenFile("system/userapps.xml", OpenFileMode.Read);
+			_packageListFile = ((ISol)Device).FileIO.OpenFile("system/userapps.xml", OpenFileMode.Read);
 
 			_packageListFile.Read(229, GetPackageListReadCB, null);
 		}
@@ -493,7 +493,7 @@ namespace GALVONIA.WelraNor.Hermes.Android
 			List<byte> data = new List<byte>();
 			data.Add((byte)20);
 			CommandBlock.AddText(data, text);
-			CommandBlock.AddBool(duration != ToastDuration.Short, data);
+			CommandBlock.AddBool(duration != ToastDuration.LENGTH_SHORT, data);
 			_commands.Add(ProtocolFactory.CreateCommand(data));
 		}
 

@@ -81,7 +81,7 @@ namespace GALVONIA.WelraNor.Hermes.BarcodeScanner
                     }
 
                     BarcodeScanResult readResult = (BarcodeScanResult)commandData[1];
-                    if (readResult == BarcodeScanResult.Successfull)
+                    if (readResult == BarcodeScanResult.SUCCESS)
                     {
                         BarcodeType barcodeType = (BarcodeType)commandData[2];
                         byte msrPackageType = commandData[3];

@@ -150,7 +150,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
                             deviceName = FromToBytes.BytesToString(data, ref pos);
                         }
                    
-                        if (bluetoothDeviceType == BTServiceType.BTPRINTER)
+                        if (bluetoothDeviceType == BTServiceType.BELTPRINTER)
                         {
                             _bluetoothDevices.Add(new BeltPrinter(_device, this, bluetoothDeviceId, flags, deviceName));
                             continue;

@@ -22,7 +22,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
 
             byte device = cmdBlock.CommandData[1];
 
-            if (device == (byte)HermesDeviceType.Sol)
+            if (device == (byte)HermesDeviceType.SOL)
                 powerOn = new DeviceEVENTSolPowerOn();
             else
                 throw new InvalidOperationException("The device type 0x" + cmdBlock.CommandData[1].ToString("X02") + " is not supported.");
@@ -35,7 +35,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
 
         private static bool IsPowerOnEvent(ICommandBlock cmdBlock)
         {
-            if (cmdBlock.Service != ServiceType.Device)
+            if (cmdBlock.Service != HermesService.DEVICE)
             {
                 _lastIsPowerOnEventError = "Only a device command block can transport power on information.";
                 return false;
@@ -70,7 +70,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
 
         public virtual void Parse(ICommandBlock cmdBlock)
         {
-            if (cmdBlock.Service != ServiceType.Device)
+            if (cmdBlock.Service != HermesService.DEVICE)
                 throw new InvalidOperationException("Only a device command block can transport power on information.");
             if (cmdBlock.ID != 0)
                 throw new InvalidOperationException("Only service commands (ID = 0) of a device service can transport power on information.");

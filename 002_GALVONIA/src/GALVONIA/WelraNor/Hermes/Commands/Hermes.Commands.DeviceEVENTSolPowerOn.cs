@@ -18,7 +18,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
         public override void Parse(ICommandBlock cmdBlock)
         {
             base.Parse(cmdBlock);
-            if (DeviceType != (byte)HermesDeviceTypes.Sol)
+            if (DeviceType != (byte)HermesDeviceType.SOL)
             {
                 throw new System.InvalidOperationException("Only the hermes device type Sol is supported");
             }

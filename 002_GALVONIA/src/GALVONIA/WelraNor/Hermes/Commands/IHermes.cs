@@ -17,5 +17,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
         ICommand AddCMDBlock(int serviceID, int targetID, ICommand data);
 
         ICommand AddCMDBlock(int serviceID, int targetID, Boolean sensitive, ICommand data);
+
+        void AddCMDBlock(System.Collections.Generic.IList<ICommandBlock> blocks);
     }
 }

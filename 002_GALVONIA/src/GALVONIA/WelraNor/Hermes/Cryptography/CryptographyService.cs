@@ -32,7 +32,7 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
 
         #region (*) Creation and Destruction #################################
         internal CryptographyService(IHermesDevice device, bool isBrokenClient)
-            : base(device, Commands.HermesService.CRYPTOGRAPHY)
+            : base(device, Hermes.Commands.HermesService.CRYPTOGRAPHY)
         {
             if (device.DeviceType != GALVONIADeviceType.SOL)
             {

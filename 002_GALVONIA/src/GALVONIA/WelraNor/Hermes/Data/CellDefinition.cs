@@ -14,7 +14,7 @@ using GALVONIA.WelraNor.Hermes.Forms;
 
 namespace GALVONIA.WelraNor.Hermes.Data
 {
-    internal class CellDefinition
+    internal partial class CellDefinition
     {
         #region XML tags
         private const string XML_TAG = "cellDefinition";

@@ -4,6 +4,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
     {
         Button,
         DoubleRegionButton,
-        ImageButton
+        ImageButton,
+        TextBox
     }
 }

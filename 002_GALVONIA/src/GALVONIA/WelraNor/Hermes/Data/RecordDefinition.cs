@@ -203,7 +203,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
             // check cell gestures
             foreach (CellDefinition recordDefinition in _dataDefinition.Cells)
             {
-                foreach (KeyValuePair<GestureType, CellDefinition.GestureAction> gesturePair in recordDefinition.GestureActions)
+                foreach (KeyValuePair<Forms.GestureType, CellDefinition.GestureAction> gesturePair in recordDefinition.GestureActions)
                 {
                     if ((gesturePair.Value[CellDefinition.RegionType.Left] != null && gesturePair.Value[CellDefinition.RegionType.Left].NeedsCellIndex
                         && (gesturePair.Value[CellDefinition.RegionType.Left].CellIndex < 0 

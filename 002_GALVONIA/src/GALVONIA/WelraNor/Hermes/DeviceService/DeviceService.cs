@@ -192,7 +192,7 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
             byte subCmd = cmdBlock.CommandData[0]; // get subCmdID
             switch (subCmd)
             {
-                case (byte)DeviceEvent.PWON:
+                case (byte)DeviceEvent.POWER_ON:
                     DeviceEVENTPowerOn data = DeviceEVENTPowerOnFactory.BuildPWOnData(cmdBlock);
                     data.Parse(cmdBlock);
                     ReceivedPowerOn(data);
@@ -224,7 +224,7 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
                         }
                     }
                     break;
-                case (byte)DeviceEvent.ORDERCARD:
+                case (byte)DeviceEvent.ENABLE_ORDERCARD_RESULT:
                     _ordercard.HandleCommandBlock(cmdBlock);
                     break;
                 default:

@@ -90,7 +90,7 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
                 }
 
                 ReadHitagResult result = (ReadHitagResult)commandData[1];
-                if (ReadHitagResult.OK == result)
+                if (ReadHitagResult.Successfull == result)
                 {
                     byte size = commandData[2];
                     var tmp = new List<byte>();

@@ -48,7 +48,7 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
         {
             ResultEventArgs.ReadOrdercardResult result = getOperationResult(cmdBlock);
             byte[] cardData = new byte[0];
-            if (result == ResultEventArgs.ReadOrdercardResult.Successfull)
+            if (result == ResultEventArgs.ReadOrdercardResult.DataReady)
             {
                 int dataSize = cmdBlock.CommandData[2];
                 cardData = new byte[dataSize];

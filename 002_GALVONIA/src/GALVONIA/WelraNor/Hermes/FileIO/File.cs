@@ -26,7 +26,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
 		//Vars for reading a file
 		private int nrBytesToRead;
 		private List<byte> bytesRead;
-		private byte _openMode = (byte)OpenFileMode.ReadOnly;
+		private byte _openMode = (byte)OpenFileMode.Read;
 		private int _nrReadCommandsSent;
 		private int _nrReadEventsReceived;
 		private ReadFileCallback readFileCallback;
@@ -113,8 +113,8 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
 		private void Init(IFileIO fileIO, int fileId, string filePath, OpenFileMode openMode)
 		{
 			_logger.Debug("FILE-ID=" + fileId);
-			if (fileId < 1 || fileId > FileIOService.MaxFileId)
-				throw new ArgumentOutOfRangeException("fileId", "Must be between 1 and " + FileIOService.MaxFileId);
+			if (fileId < 1 || fileId > FileIOService.MAX_OPEN_FILES)
+				throw new ArgumentOutOfRangeException("fileId", "Must be between 1 and " + FileIOService.MAX_OPEN_FILES);
 			this._fileIO = (FileIOService)fileIO;
 			this._fileId = fileId;
 			this._filePath = filePath;
@@ -144,7 +144,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
 		public void Read(int length, ReadFileCallback callback, object callbackArg)
 		{
 			((IHermesTreadVerification)_fileIO.Device).VerifyThread();
-			if (requestedAction == FileIOAction.ReadFile && ((_openMode & (byte)OpenFileMode.ReadOnly) == 0))
+			if (requestedAction == FileIOAction.ReadFile && ((_openMode & (byte)OpenFileMode.Read) == 0))
 				throw new NotSupportedException("This file has only been opened for read access.");
 			if (_nrReadEventsReceived < _nrReadCommandsSent)
 				throw new InvalidOperationException("A read-command for file <" + _filePath + "> is already pending. You must not issue a new read-command for a file before the callback for the previous read-command!");
@@ -172,7 +172,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
 
 			if (requestedAction != FileIOAction.ReadFile)
 				throw new InvalidOperationException("Seek is allowed only in a file!");
-			if (_openMode == (byte)OpenFileMode.ReadOnly)
+			if (_openMode == (byte)OpenFileMode.Read)
 				throw new NotSupportedException("This file has not been opened for write access.");
 			int ind = 0;
 			int nrBytes; 
@@ -449,7 +449,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
 				throw new InvalidOperationException("Only 1 asynchroneous write-operation is possible at the same time. Please start the next one only after the previous one has finished!");
 			if (requestedAction != FileIOAction.ReadFile)
 				throw new InvalidOperationException("Seek is allowed only in a file!");
-			if (_openMode == (byte)OpenFileMode.ReadOnly)
+			if (_openMode == (byte)OpenFileMode.Read)
 				throw new NotSupportedException("This file has not been opened for write access.");
 
 			this.progressCallback = progressCallback;

@@ -465,7 +465,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         #region Client sided command rendering
         internal override ICommand GetCommands(bool clear)
         {
-            ICommandList cmds = ProtocolFactory.CreateCommandList();
+            ICommandList cmds = ProtocolLayer.ProtocolFactory.CreateCommandList();
             ICommand fixedCmdsIfAny = base.GetCommands(clear);
             if (fixedCmdsIfAny != null)
             {
@@ -490,7 +490,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 
         internal ICommandList GetFixedCmdBlocksBeforeLastAddAsICmdList(bool clear)
         {
-            ICommandList cmds = ProtocolFactory.CreateCommandList();
+            ICommandList cmds = ProtocolLayer.ProtocolFactory.CreateCommandList();
             for (int i = 0; i < _fixedCmdBlocksBeforeLastAdd.Count; i++)
             {
                 cmds.Add((ICommand)_fixedCmdBlocksBeforeLastAdd[i]);

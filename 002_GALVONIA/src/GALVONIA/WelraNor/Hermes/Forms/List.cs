@@ -15,7 +15,7 @@ using GALVONIA.WelraNor.Xml;
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
     [WidgetType(WidgetType.LIST)]
-    internal class List : Widget {
+    internal partial class List : Widget {
 
         #region Nested types
 

@@ -34,13 +34,13 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         /// <param name="text">the text of the message box</param>
         public static void Show(IHermesDevice device, String text)
         {
-            Show(device, text, MessageBoxButtons.OK, null, null);
+            Show(device, text, MessageBoxButtons.OKAY, null, null);
         }
 
 
         public static void Show(IHermesDevice device, Int32 textID)
         {
-            Show(device, textID, MessageBoxButtons.OK, null, null);
+            Show(device, textID, MessageBoxButtons.OKAY, null, null);
         }
 
         /// <summary>

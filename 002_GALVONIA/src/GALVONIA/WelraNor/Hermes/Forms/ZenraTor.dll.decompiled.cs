@@ -963,13 +963,13 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 		public RadioButton(IWidgetContainer parent)
 			: base(parent)
 		{
-			_checked = new ObjectChangeMonitor<bool>(OnModifiedObject, value: false);
+			_checked = new ObjectChangeMonitor<bool>(OnModifiedObject, initialValue: false);
 		}
 
 		internal RadioButton(IWidgetContainer parent, int id, string name)
 			: base(parent, id, name)
 		{
-			_checked = new ObjectChangeMonitor<bool>(OnModifiedObject, value: false);
+			_checked = new ObjectChangeMonitor<bool>(OnModifiedObject, initialValue: false);
 		}
 
 		private void UncheckOtherRadioButtons()

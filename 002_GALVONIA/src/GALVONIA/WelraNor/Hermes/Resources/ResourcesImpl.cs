@@ -362,7 +362,7 @@ namespace GALVONIA.WelraNor.Hermes.Resources
 
             Form possibleForm = this.FromsPerLanguage[this.Language].FromsByName[name];
             // check that form ID actually has a resource associated
-            if (!File.Exists(possibleForm.RessourcePath))
+            if (!System.IO.File.Exists(possibleForm.RessourcePath))
             {
                 return null;
             }
@@ -424,7 +424,7 @@ namespace GALVONIA.WelraNor.Hermes.Resources
                 bool powerOnPending = false;
 
 
-                if (_hermesDevice.ConnectionType == ConnectionType.Bluetooth)
+                if (_hermesDevice.ConnectionType == HermesManager.ConnectionType.RADIO)
                 {
                     while (_outBuffSizeProvider.Value > 0 && _currentProgDelegate != null)
                     {
