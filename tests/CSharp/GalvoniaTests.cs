@@ -7,6 +7,9 @@ using System.Text;
 using System.Threading;
 using Com.Fenvivia.Danube.Systemcenteragent.Protobuf;
 using GALVONIA.Ethernet;
+using GALVONIA.WelraNor.Special.Interop;
+using GALVONIA.WelraNor.Special.Interop.CommonObject;
+using System.Threading.Tasks;
 using ProtoBuf;
 using Xunit;
 
@@ -96,6 +99,25 @@ namespace Backend.Tests
             {
                 deviceTcp.Stop();
                 host.Close();
+            }
+        }
+
+        // The comm server (042's service starts it so) opens its IPC port and registers its remoting objects; a
+        // client reaches "GALVONIA_Server.rem" over that port, as the 64 bit wrapper does, and asks its version.
+        [Fact]
+        public void CommServerStartsAndAnswersARequestOverIpc()
+        {
+            CommServer server = CommServer.GetInstance();
+            server.Init();
+            try
+            {
+                var ask = Task.Run(() => GALVONIA.WelraNor.Special.Interop.Remoting.Client.Factory.GetServer().ServerVersion);
+                Assert.True(ask.Wait(TimeoutMs), "the comm server did not answer");
+                Assert.Equal(typeof(CommServer).Assembly.GetName().Version, ask.Result);
+            }
+            finally
+            {
+                server.Dispose();
             }
         }
 

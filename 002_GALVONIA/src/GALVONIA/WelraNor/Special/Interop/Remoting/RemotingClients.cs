@@ -53,21 +53,29 @@ namespace GALVONIA.WelraNor.Special.Interop.Remoting
         public virtual void Connect()
         {
             _logger.Debug("RemotingClient.Connect() uri=" + _objectUri);
+            RegisterChannel(_portName);
+            _server = (T)Activator.GetObject(typeof(T), "ipc://" + SERVER_PORT_NAME + "/" + _objectUri);
+        }
+
+        /// <summary>
+        /// Opens (once a process) this client's IPC channel: it reaches the server and lets the server call back.
+        /// </summary>
+        internal static void RegisterChannel(string portName)
+        {
             lock (_channelLock)
             {
-                if (!_channels.ContainsKey(_portName))
+                if (!_channels.ContainsKey(portName))
                 {
                     BinaryServerFormatterSinkProvider provider = new BinaryServerFormatterSinkProvider();
                     provider.TypeFilterLevel = TypeFilterLevel.Full;
                     IDictionary props = new Hashtable();
-                    props["portName"] = _portName + "_" + System.Diagnostics.Process.GetCurrentProcess().Id;
-                    props["name"] = _portName;
+                    props["portName"] = portName + "_" + System.Diagnostics.Process.GetCurrentProcess().Id;
+                    props["name"] = portName;
                     IpcChannel channel = new IpcChannel(props, new BinaryClientFormatterSinkProvider(), provider);
                     ChannelServices.RegisterChannel(channel, false);
-                    _channels[_portName] = channel;
+                    _channels[portName] = channel;
                 }
             }
-            _server = (T)Activator.GetObject(typeof(T), "ipc://" + SERVER_PORT_NAME + "/" + _objectUri);
         }
 
         public void SetLogging(LogType logType)
@@ -195,8 +203,11 @@ namespace GALVONIA.WelraNor.Special.Interop.Remoting.Client
     /// <summary>Reaches the comm server's "GALVONIA_Server.rem" object.</summary>
     internal static class Factory
     {
+        private const string CLIENT_PORT_NAME = "F3C5B0E2A1D94C7E8B6A2D4F1E0C9B7A";
+
         public static IServer GetServer()
         {
+            RemotingClient<IClassicInterop2>.RegisterChannel(CLIENT_PORT_NAME);
             return (IServer)Activator.GetObject(typeof(IServer), "ipc://" + RemotingClient<IClassicInterop2>.SERVER_PORT_NAME + "/GALVONIA_Server.rem");
         }
     }
