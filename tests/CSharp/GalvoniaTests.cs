@@ -103,7 +103,8 @@ namespace Backend.Tests
         }
 
         // The comm server (042's service starts it so) opens its IPC port and registers its remoting objects; a
-        // client reaches "GALVONIA_Server.rem" over that port, as the 64 bit wrapper does, and asks its version.
+        // client reaches "GALVONIA_Server.rem" over that port, as the 64 bit wrapper does, and asks its version;
+        // then the classic client has it open the Hermes port, which answers a handheld's hello on loopback.
         [Fact]
         public void CommServerStartsAndAnswersARequestOverIpc()
         {
@@ -114,6 +115,35 @@ namespace Backend.Tests
                 var ask = Task.Run(() => GALVONIA.WelraNor.Special.Interop.Remoting.Client.Factory.GetServer().ServerVersion);
                 Assert.True(ask.Wait(TimeoutMs), "the comm server did not answer");
                 Assert.Equal(typeof(CommServer).Assembly.GetName().Version, ask.Result);
+
+                // The OCX's client asks the server (over IPC) to open the Hermes ethernet port; a handheld on this
+                // machine then says HELLO_HOST there and the server answers with its name.
+                int hermesPort;
+                using (var probe = new UdpClient(new IPEndPoint(IPAddress.Loopback, 0)))
+                    hermesPort = ((IPEndPoint)probe.Client.LocalEndPoint).Port;
+                var client = new GALVONIA.WelraNor.Special.Interop.Remoting.ClassicRemotingClient();
+                try
+                {
+                    var open = Task.Run(() =>
+                    {
+                        client.Connect();
+                        client.Open(new ClassicConnectParams { comPort = "", hermesPort = hermesPort });
+                    });
+                    Assert.True(open.Wait(TimeoutMs), "the comm server did not open");
+
+                    using (var device = new UdpClient(new IPEndPoint(IPAddress.Loopback, 0)))
+                    {
+                        device.Client.ReceiveTimeout = TimeoutMs;
+                        SendText(device, new IPEndPoint(IPAddress.Loopback, hermesPort), "HELLO_HOST\nName=DEV7\nProtocols=HERMESTCP\n\n");
+                        var from = new IPEndPoint(IPAddress.Any, 0);
+                        string hello = Encoding.ASCII.GetString(device.Receive(ref from));
+                        Assert.Equal("HELLO_CLIENT\nName=" + Environment.MachineName + "\nProtocol=HERMESTCP\n\n", hello);
+                    }
+                }
+                finally
+                {
+                    client.Dispose();
+                }
             }
             finally
             {

@@ -7,7 +7,7 @@ using GALVONIA.WelraNor.Utils.Hermes;
 
 namespace GALVONIA.Ethernet.Hermes
 {
-    class CommunicationManager : IHermesCommChannel
+    class CommunicationManager : IHermesCommChannel, IStartable
     {
         private UdpEndpoint _udpEndpoint;
         private static NLog.Logger _logger = NLog.LogManager.GetLogger("GALVONIA.Ethernet.Hermes.CommunicationManager");
