@@ -8,7 +8,7 @@ using GALVONIA.WelraNor.Hermes;
 
 namespace GALVONIA.WelraNor
 {
-    class HermesManager
+    public class HermesManager
     {
         private static Logger _logger = LogManager.GetLogger(typeof(HermesManager).ToString());
 

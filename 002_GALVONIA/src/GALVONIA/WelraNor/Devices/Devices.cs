@@ -10,7 +10,7 @@ namespace GALVONIA.WelraNor.Devices
 
 	internal delegate void DeviceEventHandler(object sender, DeviceEventArgs e);
 
-	internal interface IDevice
+	public interface IDevice
 	{
 		GALVONIADeviceType	DeviceType
 		{ get; }
@@ -79,7 +79,7 @@ namespace GALVONIA.WelraNor.Devices
 		{ get; }
 	}
 
-	internal enum GALVONIADeviceType
+	public enum GALVONIADeviceType
 	{
 		DON =	0x80,
 		LEO =	0,

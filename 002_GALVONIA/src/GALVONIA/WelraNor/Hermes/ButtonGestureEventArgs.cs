@@ -4,7 +4,7 @@ using GALVONIA.WelraNor.Hermes.Forms;
 namespace GALVONIA.WelraNor.Hermes {
    namespace Forms {
 
-      internal class ButtonGestureEventArgs : EventArgs {
+      public class ButtonGestureEventArgs : EventArgs {
          private GestureType _gestureType;
 
          public ButtonGestureEventArgs(GestureType gestureType) {

@@ -7,7 +7,7 @@ namespace GALVONIA.WelraNor.Hermes
 
 	using System;
 
-	internal interface IMacro
+	public interface IMacro
 	{
 		string	TargetPath
 		{ get; }
@@ -19,14 +19,14 @@ namespace GALVONIA.WelraNor.Hermes
 		void	Write(int macroId, string targetPath);
 	}
 
-	internal interface IMacro<CMD_TYPE> : IMacro
+	public interface IMacro<CMD_TYPE> : IMacro
 	{
 		CMD_TYPE	Commands
 		{ get; }
 	}
 
 
-	internal interface IMacros
+	public interface IMacros
 	{
 		void SetMacroResourcePath(string path);
 

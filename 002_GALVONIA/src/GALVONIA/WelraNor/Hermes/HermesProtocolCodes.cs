@@ -153,7 +153,7 @@ namespace GALVONIA.WelraNor.Devices.Hermes
 
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-    internal partial class List
+    public partial class List
     {
         /// <summary>Most data bytes one list command may carry: the data a command block holds.</summary>
         private const int MAX_CMD_DATA_LENGTH = Commands.CommandBlock.MAX_DATA_LENGTH;

@@ -30,7 +30,7 @@ namespace GALVONIA.WelraNor.Hermes
 namespace GALVONIA.WelraNor.Hermes.Android
 {
     /// <summary>The Android service of a Sol handheld as its users see it: its commands and what it reports back.</summary>
-    internal interface IAndroid : IAndroidServiceCommands
+    public interface IAndroid : IAndroidServiceCommands
     {
         event EventHandler<ReceivedCommandBlockEventArgs> ReceivedCommandBlock;
     }
@@ -47,13 +47,13 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 {
 #pragma warning disable 618
     /// <summary>A belt printer macro (the older macro interface).</summary>
-    internal interface IBeltPrinterMacro : IMacro<IBeltPrinterCommands>
+    public interface IBeltPrinterMacro : IMacro<IBeltPrinterCommands>
     {
     }
 #pragma warning restore 618
 
     /// <summary>A belt printer macro (the Hermes macro interface).</summary>
-    internal interface IBeltPrinterMacro2 : GALVONIA.WelraNor.Hermes.IMacro<IBeltPrinterCommands>
+    public interface IBeltPrinterMacro2 : GALVONIA.WelraNor.Hermes.IMacro<IBeltPrinterCommands>
     {
     }
 }

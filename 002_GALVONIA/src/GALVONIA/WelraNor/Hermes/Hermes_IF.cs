@@ -18,7 +18,7 @@ namespace GALVONIA.WelraNor.Hermes
 
 	using GALVONIA.WelraNor.Devices;
 
-	internal interface IHermesDevice : IDevice
+	public interface IHermesDevice : IDevice
 	{
 		System.IAsyncResult BeginInvoke(Delegate method, params Object[] args);
 		Object EndInvoke(IAsyncResult asyncResult);

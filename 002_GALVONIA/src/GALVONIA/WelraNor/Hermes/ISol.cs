@@ -12,7 +12,7 @@ namespace GALVONIA.WelraNor.Hermes
 	using GALVONIA.WelraNor.Hermes.Android;
 	using GALVONIA.WelraNor.Hermes.Bluetooth;
 
-	internal interface ISol : IHermesDevice
+	public interface ISol : IHermesDevice
 	{
 		int		ResourceChecksum
 		{ get; }
@@ -79,7 +79,7 @@ namespace GALVONIA.WelraNor.Hermes
 	}
 
 
-	internal enum SolDisplayType
+	public enum SolDisplayType
 	{
 		SolT,
 		SolO

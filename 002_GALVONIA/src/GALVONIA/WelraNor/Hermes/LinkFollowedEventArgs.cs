@@ -4,7 +4,7 @@ using GALVONIA.WelraNor.Hermes.Data;
 namespace GALVONIA.WelraNor.Hermes {
    namespace Forms {
 
-      internal class LinkFollowedEventArgs : EventArgs {
+      public class LinkFollowedEventArgs : EventArgs {
          private IRecord _record;
          private int _cellIndex;
 

@@ -4,7 +4,7 @@ using GALVONIA.WelraNor.Hermes.Forms;
 namespace GALVONIA.WelraNor.Hermes {
    namespace Forms {
 
-      internal class ListCellGestureEventArgs : ListCellEventArgs {
+      public class ListCellGestureEventArgs : ListCellEventArgs {
          private readonly Gesture _gesture;
 
          public Gesture Gesture {

@@ -5,7 +5,7 @@ using GALVONIA.WelraNor.Hermes.Data;
 namespace GALVONIA.WelraNor.Hermes {
    namespace Forms {
 
-      internal class ListReceivedOfflineDataEventArgs : EventArgs {
+      public class ListReceivedOfflineDataEventArgs : EventArgs {
          private IRecord _lastModifiedRecord;
          private IList<IRecord> _modifiedRecords;
 

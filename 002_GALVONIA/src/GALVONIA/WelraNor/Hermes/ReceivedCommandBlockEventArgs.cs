@@ -8,7 +8,7 @@ namespace GALVONIA.WelraNor.Hermes
     /// <summary>
     /// EventArgs helper; which allows to send a command block objects via an delegate call
     /// </summary>
-    internal class ReceivedCommandBlockEventArgs : EventArgs
+    public class ReceivedCommandBlockEventArgs : EventArgs
     {
         private ICommandBlock _block;
 

@@ -3,7 +3,7 @@ using GALVONIA.WelraNor.Utils;
 
 namespace GALVONIA.WelraNor.RalraRia
 {
-  interface ICommands
+  public interface ICommands
   {
     GALVONIA.WelraNor.Utils.ICommand SendSequence(IList<byte> data);
     

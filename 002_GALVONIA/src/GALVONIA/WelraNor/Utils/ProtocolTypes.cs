@@ -7,7 +7,7 @@ using System.Collections.Generic;
 namespace GALVONIA.WelraNor.Utils
 {
     /// <summary>One command of a telegram: its raw bytes.</summary>
-    interface ICommand : GALVONIA.WelraNor.Serialization.ISerialization
+    public interface ICommand : GALVONIA.WelraNor.Serialization.ISerialization
     {
         bool Sensitive { get; set; }
         byte[] RawData { get; set; }
@@ -15,7 +15,7 @@ namespace GALVONIA.WelraNor.Utils
     }
 
     /// <summary>A list of commands; itself a command whose raw data are its commands' bytes in order.</summary>
-    interface ICommandList : ICommand, System.Collections.IList
+    public interface ICommandList : ICommand, System.Collections.IList
     {
         new ICommand this[int index] { get; set; }
         int Add(ICommand value);

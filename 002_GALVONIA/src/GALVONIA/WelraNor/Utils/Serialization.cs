@@ -4,7 +4,7 @@ using System.Xml;
 namespace GALVONIA.WelraNor.Serialization
 {
     /// <summary>Objects that write themselves to an XML element and read themselves back.</summary>
-    interface ISerialization
+    public interface ISerialization
     {
         bool InitFromXmlNode(XmlElement node);
         XmlElement ToXmlNode(bool bEncodeBinToBase64);

@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Android
 {
-	class ComponentName
+	public class ComponentName
 	{
 		readonly private string _packageName;
 		readonly private string _className;

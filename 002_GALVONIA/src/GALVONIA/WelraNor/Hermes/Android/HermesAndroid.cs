@@ -3,9 +3,9 @@ namespace GALVONIA.WelraNor.Hermes.Android
 	using System;
 	using System.Collections.Generic;
 
-	internal delegate void ActivityErrorDelegate(string errorDescription);
-	internal delegate void ActivityFinishedDelegate(int resultCode, IDictionary<string, object> extras);
-	internal delegate void PackageListDelegate(IList<PackageInfo> packages);
+	public delegate void ActivityErrorDelegate(string errorDescription);
+	public delegate void ActivityFinishedDelegate(int resultCode, IDictionary<string, object> extras);
+	public delegate void PackageListDelegate(IList<PackageInfo> packages);
 
 	internal enum ActivityResultCode
 	{
@@ -39,13 +39,13 @@ namespace GALVONIA.WelraNor.Hermes.Android
 		PLAY_SOUND				= 0x15
 	}
 
-	internal enum ToastDuration : byte
+	public enum ToastDuration : byte
 	{
 		LENGTH_SHORT	= 0,
 		LENGTH_LONG		= 1
 	}
 
-	internal struct PackageInfo
+	public struct PackageInfo
 	{
 		public string	Name;
 		public string	ApplicationLabel;
@@ -53,7 +53,7 @@ namespace GALVONIA.WelraNor.Hermes.Android
 		public int		VersionCode;
 	}
 
-	internal interface IAndroidServiceMacroCommands
+	public interface IAndroidServiceMacroCommands
 	{
 		void AddFilterKey(string key);
 
@@ -85,7 +85,7 @@ namespace GALVONIA.WelraNor.Hermes.Android
 		void SetData(Uri uri);
 	}
 
-	internal interface IAndroidServiceCommands : IAndroidServiceMacroCommands
+	public interface IAndroidServiceCommands : IAndroidServiceMacroCommands
 	{
 		void StartActivityForResult(ActivityFinishedDelegate onFinished, ActivityErrorDelegate onError);
 		void GetInstalledUserApps(PackageListDelegate handler);

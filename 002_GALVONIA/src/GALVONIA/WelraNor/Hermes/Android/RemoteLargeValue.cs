@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Android
 {
-	class RemoteLargeValue
+	public class RemoteLargeValue
 	{
 		public Int32 FileID { get; private set; }
 		internal bool FromHandheld { get; set; }
@@ -32,12 +32,12 @@ namespace GALVONIA.WelraNor.Hermes.Android
 		}
 	}
 
-	class RemoteLargeString : RemoteLargeValue
+	public class RemoteLargeString : RemoteLargeValue
 	{
 		public RemoteLargeString(UInt16 fileId) : base(fileId) { }
 		internal RemoteLargeString(UInt16 fileId, bool fromHandheld) : base(fileId, fromHandheld) { }
 	}
-	class RemoteLargeByteArray : RemoteLargeValue
+	public class RemoteLargeByteArray : RemoteLargeValue
 	{
 		public RemoteLargeByteArray(UInt16 fileId) : base(fileId) { }
 		internal RemoteLargeByteArray(UInt16 fileId, bool fromHandheld) : base(fileId, fromHandheld) { }

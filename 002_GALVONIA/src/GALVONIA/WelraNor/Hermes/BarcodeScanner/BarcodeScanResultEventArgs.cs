@@ -5,7 +5,7 @@ namespace GALVONIA.WelraNor.Hermes.BarcodeScanner
     /// <summary>
     /// Event Args for the scan result event.
     /// </summary>
-    internal class BarcodeScanResultEventArgs : System.EventArgs
+    public class BarcodeScanResultEventArgs : System.EventArgs
     {
         public BarcodeScanResult Result { get; private set; }
 

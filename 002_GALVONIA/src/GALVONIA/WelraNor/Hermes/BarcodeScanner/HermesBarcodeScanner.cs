@@ -2,7 +2,7 @@ namespace GALVONIA.WelraNor.Hermes.BarcodeScanner
 {
 	using System;
 
-	internal enum BarcodeScanResult : byte
+	public enum BarcodeScanResult : byte
 	{
 		SUCCESS		= 0,
 		TIMEOUT		= 1,
@@ -11,7 +11,7 @@ namespace GALVONIA.WelraNor.Hermes.BarcodeScanner
 	}
 
 	[Flags]
-	internal enum BarcodeScannerOption
+	public enum BarcodeScannerOption
 	{
 		NONE					= 0,
 		ILLUMINATION_ENABLED	= 0x0001,
@@ -19,7 +19,7 @@ namespace GALVONIA.WelraNor.Hermes.BarcodeScanner
 		REPEAT_SCANNING			= 0x0004
 	}
 
-	internal enum BarcodeType
+	public enum BarcodeType
 	{
 		AztecCode				= 0,
 		Codabar					= 1,
@@ -73,7 +73,7 @@ namespace GALVONIA.WelraNor.Hermes.BarcodeScanner
 		GridMatrix				= 49
 	}
 
-	internal interface IBarcodeScanner
+	public interface IBarcodeScanner
 	{
 		void StartScan(byte timeout, BarcodeScannerOption flags, params BarcodeType[] barcodeTypes);
 		void CancelScan();

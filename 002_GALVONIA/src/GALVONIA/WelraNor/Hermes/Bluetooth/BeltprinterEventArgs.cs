@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Bluetooth
 {
-    internal class BeltprinterEventArgs: EventArgs
+    public class BeltprinterEventArgs: EventArgs
     {
         internal BeltprinterEventArgs(BeltPrinterJobResultCode errorCode)
         {

@@ -2,13 +2,13 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Bluetooth
 {
-    internal delegate void BluetoothServiceListReceived();
+    public delegate void BluetoothServiceListReceived();
 
     /// <summary>
     /// Encapsulates a very basic service on any remote device. Might be further
     /// specialized e.g. as BeltPrinter.
     /// </summary>
-    internal interface IBTService
+    public interface IBTService
     {
         BTServiceType BTServiceType { get; }
         Boolean HasExtendedInformation { get; }
@@ -18,7 +18,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
     /// <summary>
     /// Encapsulates a specialized <see cref="IBTService"/>, that represents a BluePrint.
     /// </summary>
-    internal interface IBeltPrinter : IBTService
+    public interface IBeltPrinter : IBTService
     {
         [Obsolete("Use GALVONIA.WelraNor.Hermes.Bluetooth.IBeltPrinter.CreateBeltPrinterMacro2 instead", false)]
         IBeltPrinterMacro CreateBeltPrinterMacro();

@@ -2,7 +2,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 {
 	
 	
-	internal enum BTServiceType
+	public enum BTServiceType
 	{
 		BELTPRINTER = 0x0000,
 		UNKNOWN = 0xffff

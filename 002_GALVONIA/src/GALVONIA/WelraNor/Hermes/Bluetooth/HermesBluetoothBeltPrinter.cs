@@ -14,7 +14,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 	/// <summary>
 	/// font type
 	/// </summary>
-	internal enum BeltPrinterFontType:byte
+	public enum BeltPrinterFontType:byte
 	{
 		NormalSizeCharacters =			0x01,
 		NormalSizeExternalCharacters =	0x08
@@ -23,7 +23,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 	/// <summary>
 	/// font rotation
 	/// </summary>
-	internal enum BeltPrinterFontRotation:byte
+	public enum BeltPrinterFontRotation:byte
 	{
 		NoRotation		= 0x0,
 		Degrees90		= 0x1,
@@ -34,7 +34,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 	/// <summary>
 	/// font size
 	/// </summary>
-	internal enum BeltPrinterFontSize:byte
+	public enum BeltPrinterFontSize:byte
 	{
 		HalfCharacter			= 0x01,
 		SameScale				= 0x02,
@@ -120,7 +120,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 		Dot3
 	}
 
-	internal enum BeltPrinterBarQRCodeErrorCorrection:byte
+	public enum BeltPrinterBarQRCodeErrorCorrection:byte
 	{
 		Recovery7 = 0,
 		Recovery15,
@@ -128,7 +128,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 		Recovery30
 	}
 
-	internal enum BeltPrinterBarQRCodeModuleSize:byte
+	public enum BeltPrinterBarQRCodeModuleSize:byte
 	{
 		Dot2 = 2,
 		Dot3,
@@ -139,7 +139,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 		Dot8
 	}
 
-	internal enum BeltPrinterBarQRCodeType:byte
+	public enum BeltPrinterBarQRCodeType:byte
 	{
 		Model1 = 0,
 		Model2
@@ -148,7 +148,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 	#endregion
 
 	#region Codepages
-	internal enum BeltPrinterCodepage:byte
+	public enum BeltPrinterCodepage:byte
 	{
 		OEM_850 = 0,
 		OEM_852,
@@ -163,7 +163,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 
 	#region Printer result code / general error
 
-	internal enum BeltPrinterGeneralErrorCode
+	public enum BeltPrinterGeneralErrorCode
 	{
 		OMBT_NO_ERROR							= 0x0000,
 		OMBT_COMMUNICATION_ERROR				= 0x0101,
@@ -209,7 +209,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
 		OMBT_LONG_LINK_RELEASE_NOT_SUPP			= 0x1070
 	}
 	
-	internal enum BeltPrinterJobResultCode
+	public enum BeltPrinterJobResultCode
 	{
 		OKAY						= (int)BeltPrinterGeneralErrorCode.OMBT_NO_ERROR					+ 0xAAFF,
 		PRINTER_NOT_FOUND			= (int)BeltPrinterGeneralErrorCode.OMBT_WRONG_CONNECTION_DATA,

@@ -6,7 +6,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
     /// This interface covers all commands related to the Hermes BluetoothService.
     /// This versions refers to the Version 6.45 of the API.
     /// </summary>
-    internal interface IBeltPrinterCommands
+    public interface IBeltPrinterCommands
     {
         void MarkerFeed(byte distance);
         void PaperFeed(short distance);

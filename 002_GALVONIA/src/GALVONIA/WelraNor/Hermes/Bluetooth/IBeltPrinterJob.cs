@@ -5,7 +5,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
     /// <summary>
     /// Encapsulates the complete creating and execution of a BluePrint Job.
     /// </summary>
-    internal interface IBeltPrinterJob
+    public interface IBeltPrinterJob
     {
         IBeltPrinterCommands Commands
         {

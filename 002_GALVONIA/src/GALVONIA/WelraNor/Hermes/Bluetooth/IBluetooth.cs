@@ -6,7 +6,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
     /// <summary>
     /// Encapsulates a remote bluetooth device.
     /// </summary>
-    internal interface IBluetooth
+    public interface IBluetooth
     {
         /// <summary>
         /// All services that have been found on the device asynchronously in

@@ -11,7 +11,7 @@ namespace GALVONIA.WelraNor.Hermes.Bluetooth
     /// for example, which can group multiple <see cref="GALVONIA.WelraNor.Hermes.IWidget">widgets</see>.
     /// </summary>
     [Obsolete("Use GALVONIA.WelraNor.Hermes.IMacro<...> instead",false)]
-    internal interface IMacro<CMD_TYPE_IF>
+    public interface IMacro<CMD_TYPE_IF>
     {
         /// <summary>
         /// This specialized version of <see cref="GALVONIA.WelraNor.Utils.ICommandList"/> takes widgets.

@@ -1,6 +1,6 @@
 namespace GALVONIA.WelraNor.Hermes.Bluetooth
 {
-    internal enum PrintMode
+    public enum PrintMode
     {
         NoPaperFeedPaperWithoutMarker,
         PaperFeedAtPowerOnAndOpenClosePaperWithMarker = 0x02,

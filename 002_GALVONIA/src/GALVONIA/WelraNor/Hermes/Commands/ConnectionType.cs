@@ -3,7 +3,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
     /// <summary>
     /// This enumeration qualifies the differentt communication types for Hermes
     /// </summary>
-    internal enum ConnectionType
+    public enum ConnectionType
     {
         /// <summary>
         /// indicates a connection thru a wireless communication channel, e.g. WLan,

@@ -3,7 +3,7 @@ using System.Collections.Generic;
 
 namespace GALVONIA.WelraNor.Hermes.Commands
 {
-    class DataPackageView : IList<byte>
+    public class DataPackageView : IList<byte>
     {
         public DataPackageView(IList<byte> data, int startPos, int len)
         {

@@ -4,7 +4,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
     /// This is just a collection of all Hermes Services to make them more 
     /// accessible.
     /// </summary>
-    internal enum HermesService: int
+    public enum HermesService: int
     {
         /// <summary>
         /// The Device Service.

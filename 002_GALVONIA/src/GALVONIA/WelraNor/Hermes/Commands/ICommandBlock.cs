@@ -3,7 +3,7 @@ using GALVONIA.WelraNor.Utils;
 
 namespace GALVONIA.WelraNor.Hermes.Commands
 {
-    internal interface ICommandBlock: ICommand, ISerialization
+    public interface ICommandBlock: ICommand, ISerialization
     {
         HermesService Service { get; set; }
         int ServiceByVal { get; set; }

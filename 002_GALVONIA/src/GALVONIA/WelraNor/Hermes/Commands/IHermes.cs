@@ -7,7 +7,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
     /// <summary>
     /// Encapsulates an Hermes command pipe.
     /// </summary>
-    internal interface IHermes: ICommands
+    public interface IHermes: ICommands
     {
         /// <summary>
         /// Adds a <em>ICommand</em> to the command pipe.

@@ -2,17 +2,17 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Cryptography
 {
-    internal enum MasterSecretRenewalResult
+    public enum MasterSecretRenewalResult
     {
         Successfull,
         ClientNotTrusted,
         ErrorOnClient
     }
 
-    internal delegate void MasterSecretRenewalFinishedEventHandler(Object sender,
+    public delegate void MasterSecretRenewalFinishedEventHandler(Object sender,
         MasterSecretRenewalFinishedEventArgs e);
 
-    internal interface ICryptography
+    public interface ICryptography
     {
         void InitiateMasterSecretRenewal(SecureByteArray premasterSecret);
         event MasterSecretRenewalFinishedEventHandler MasterSecretRenewalFinished;

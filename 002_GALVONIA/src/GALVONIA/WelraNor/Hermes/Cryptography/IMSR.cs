@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Cryptography
 {
-    internal enum ReadMSRResult
+    public enum ReadMSRResult
     {
         Successfull,
         Timeout,
@@ -12,9 +12,9 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
         MSRTestPending
     }
 
-    internal delegate void ReadMSRFinishedEventHandler(Object sender, ReadMSRFinishedEventArgs e);
+    public delegate void ReadMSRFinishedEventHandler(Object sender, ReadMSRFinishedEventArgs e);
 
-    internal interface IMSR
+    public interface IMSR
     {
         void ReadMSR(Byte timeout, SecureByteArray masterKey);
         void StartAuth(SecureByteArray masterKey);

@@ -5,7 +5,7 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
     /// <summary>
     /// Inherits EventArgs and contains the data for the MSR's new master secret event.
     /// </summary>
-    internal class MasterSecretRenewalFinishedEventArgs : EventArgs
+    public class MasterSecretRenewalFinishedEventArgs : EventArgs
     {
         private SecureByteArray _data;
         private MasterSecretRenewalResult _result;

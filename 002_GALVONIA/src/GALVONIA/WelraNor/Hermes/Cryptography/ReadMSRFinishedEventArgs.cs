@@ -3,7 +3,7 @@ using GALVONIA.WelraNor.Utils;
 
 namespace GALVONIA.WelraNor.Hermes.Cryptography
 {
-    class ReadMSRFinishedEventArgs : EventArgs, IDisposable
+    public class ReadMSRFinishedEventArgs : EventArgs, IDisposable
     {
         private ReadMSRResult _result;
         private SecureMSRData _track1;

@@ -10,7 +10,7 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
     /// Key material and card data: a byte buffer pinned in memory that is cleared when disposed (as
     /// PinnedByteArray), so no copies of it are left behind by the garbage collector.
     /// </summary>
-    sealed class SecureByteArray : IEnumerable<byte>, IDisposable
+    public sealed class SecureByteArray : IEnumerable<byte>, IDisposable
     {
         private byte[] _data;
         private GCHandle _handle;

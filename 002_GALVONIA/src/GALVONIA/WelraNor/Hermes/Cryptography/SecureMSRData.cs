@@ -7,7 +7,7 @@ namespace GALVONIA.WelraNor.Hermes.Cryptography
     /// <summary>
     /// Simple wrapper around the SecureByteArray which contains MSR-Data
     /// </summary>
-    class SecureMSRData : IEnumerable<byte>, IDisposable
+    public class SecureMSRData : IEnumerable<byte>, IDisposable
     {
         /// <summary>
         /// The actual MSR Data.

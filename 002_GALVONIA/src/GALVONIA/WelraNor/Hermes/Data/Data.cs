@@ -121,7 +121,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
 	/// <summary>
 	/// Contains a set of objects fo be displayed in the listview.
 	/// </summary>
-	internal class RecordSetViewData
+	public class RecordSetViewData
 	{
 		readonly RecordSet _recordSet;
 		readonly RecordDefinition _recordDefinition;
@@ -148,7 +148,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
 		}
 	}
 
-	internal sealed class RecordCell
+	public sealed class RecordCell
 	{
 		readonly CellDefinition _definition;
 		object _value;
@@ -233,7 +233,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
 		}
 	}
 
-	internal sealed class Record : IRecord
+	public sealed class Record : IRecord
 	{
 		readonly RecordDataDefinition _definition;
 		RecordSet _collection;
@@ -353,7 +353,7 @@ namespace GALVONIA.WelraNor.Hermes.Data
 		}
 	}
 
-	internal class RecordDataDefinition
+	public class RecordDataDefinition
 	{
 		IList<CellDefinition> _cells;
 

@@ -6,20 +6,20 @@ using GALVONIA.WelraNor.Hermes.FileIO;
 
 namespace GALVONIA.WelraNor.Hermes.Data
 {
-    internal interface IData: IDisposable
+    public interface IData: IDisposable
     {
         void Download(IDataObject obj);
         void SetStringTable(RecordSet recSet);
         void GetChecksum(ChecksumCallback callback);
     }
 
-    internal interface IDataObject
+    public interface IDataObject
     {
         Stream SourceStream { get; }
         String DeviceDataPath { get; }
     }
 
-    internal interface IRecord
+    public interface IRecord
     {
         object Tag { get; set; }
         string TemplateName { get; set; }

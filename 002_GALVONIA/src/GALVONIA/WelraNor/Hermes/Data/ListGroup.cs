@@ -6,7 +6,7 @@ using GALVONIA.WelraNor.Hermes.Forms;
 using GALVONIA.WelraNor.Utils;
 
 namespace GALVONIA.WelraNor.Hermes.Data {
-    class ListGroup : Collection<ListItem> {
+    public class ListGroup : Collection<ListItem> {
         /// <summary>
         /// The command builder of this group, with internal visibility so that children can reference it in commit contexts.
         /// </summary>

@@ -8,7 +8,7 @@ using System.Globalization;
 
 namespace GALVONIA.WelraNor.Hermes.Data
 {
-    internal sealed class RecordDefinition
+    public sealed class RecordDefinition
     {
         internal const string XML_YES = "yes";
         internal const string XML_NO = "no";

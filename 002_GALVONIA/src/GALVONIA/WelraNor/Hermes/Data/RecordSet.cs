@@ -13,7 +13,7 @@ namespace GALVONIA.WelraNor.Hermes.Data {
     /// 
     /// All items must have and share the same RecordDefinition. This constraint is verified when an item is added.
     /// </summary>
-    sealed class RecordSet : Collection<Record>, IDataObject {
+    public sealed class RecordSet : Collection<Record>, IDataObject {
         private RecordDataDefinition _recordDefinition;
         private readonly int _id;
         private string _name;

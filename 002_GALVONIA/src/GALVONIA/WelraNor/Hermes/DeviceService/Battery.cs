@@ -5,7 +5,7 @@ using GALVONIA.WelraNor.ProtocolLayer;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal sealed class BatteryEventArgs : EventArgs
+    public sealed class BatteryEventArgs : EventArgs
     {
         private byte _chargingPercentage;
         private bool _isCharging;

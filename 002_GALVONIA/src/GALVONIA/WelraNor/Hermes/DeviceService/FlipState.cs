@@ -1,6 +1,6 @@
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal enum FlipState
+    public enum FlipState
     {
         NORMAL,
         INVERTED

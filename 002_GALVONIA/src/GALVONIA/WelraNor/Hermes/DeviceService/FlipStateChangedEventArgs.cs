@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal class FlipStateChangedEventArgs : EventArgs
+    public class FlipStateChangedEventArgs : EventArgs
     {
         private FlipState _flipState;
 

@@ -1,6 +1,6 @@
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal enum Galvonia7ButtonEventType
+    public enum Galvonia7ButtonEventType
     {
         LEFT_BUTTON_DOWN,
         LEFT_BUTTON_UP,

@@ -5,7 +5,7 @@ using GALVONIA.WelraNor.Hermes.Galvonia7;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    class Galvonia7ButtonStateChangedEventArgs : EventArgs
+    public class Galvonia7ButtonStateChangedEventArgs : EventArgs
     {
         private readonly Galvonia7ButtonEventType _eventType;
         public Galvonia7ButtonStateChangedEventArgs(Galvonia7ButtonEventType eventType)

@@ -3,7 +3,7 @@ using System.Collections.Generic;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal interface IBattery
+    public interface IBattery
     {
         event EventHandler<BatteryEventArgs> BatteryEvent;
 

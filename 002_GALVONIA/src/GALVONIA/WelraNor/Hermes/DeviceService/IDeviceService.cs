@@ -3,7 +3,7 @@ using System;
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
     [CLSCompliant(true)]
-    internal interface IDeviceService
+    public interface IDeviceService
     {
         IStatusBar StatusBar
         {

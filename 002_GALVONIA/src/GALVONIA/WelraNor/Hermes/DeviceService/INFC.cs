@@ -3,7 +3,7 @@ using System;
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
 
-    internal enum ReadNFCResult
+    public enum ReadNFCResult
     {
         Successfull,
         Timeout,
@@ -13,16 +13,16 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
     }
 
     // see hermes_dev.h
-    internal enum NFCISONorm
+    public enum NFCISONorm
     {
         Unknown = 0x00,
         ISO15693 = 0x20,
         ISO14443A = 0x30
     }
 
-    internal delegate void NFCReadUIDFinishedEventHandler(Object sender, NFCReadUIDFinishedEventArgs e);
+    public delegate void NFCReadUIDFinishedEventHandler(Object sender, NFCReadUIDFinishedEventArgs e);
 
-    internal interface INFC
+    public interface INFC
     {
         void ReadUID(Byte timeout);
         void CancelReadUID();

@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal enum PlainReadMSRResult
+    public enum PlainReadMSRResult
     {
         Successfull,
         Timeout,
@@ -11,9 +11,9 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
         MSRTestPending
     }
 
-    internal delegate void PlainReadMSRFinishedEventHandler(Object sender, PlainReadMSRFinishedEventArgs e);
+    public delegate void PlainReadMSRFinishedEventHandler(Object sender, PlainReadMSRFinishedEventArgs e);
 
-    internal interface IPlainMSR
+    public interface IPlainMSR
     {
         void ReadMSR(Byte timeout);
         void CancelReadMSR();

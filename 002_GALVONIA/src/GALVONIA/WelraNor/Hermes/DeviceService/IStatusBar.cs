@@ -3,9 +3,9 @@ using System.Drawing;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal delegate void IconTouchedEventHandler(Object sender, IconTouchedEventArgs e);
+    public delegate void IconTouchedEventHandler(Object sender, IconTouchedEventArgs e);
 
-    internal interface IStatusBar
+    public interface IStatusBar
     {
         void EnableEvents(params StatusBarIcon[] icons);
         void SetState(StatusBarIcon icon, Color color, byte interval);

@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal class IconTouchedEventArgs : EventArgs
+    public class IconTouchedEventArgs : EventArgs
     {
         private StatusBarIcon _icon;
 

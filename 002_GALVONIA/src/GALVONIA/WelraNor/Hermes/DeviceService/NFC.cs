@@ -6,7 +6,7 @@ using GALVONIA.WelraNor.ProtocolLayer;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal struct NFCTag {
+    public struct NFCTag {
         public byte[] UID;
         public NFCISONorm ISONorm;
 

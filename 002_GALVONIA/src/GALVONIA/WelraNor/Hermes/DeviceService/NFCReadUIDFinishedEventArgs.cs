@@ -5,7 +5,7 @@ using NLog;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    class NFCReadUIDFinishedEventArgs : EventArgs
+    public class NFCReadUIDFinishedEventArgs : EventArgs
     {
         private ReadNFCResult _result;
         private NFCTag[] _tags;

@@ -6,7 +6,7 @@ using GALVONIA.WelraNor.ProtocolLayer;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal class PlainReadMSRFinishedEventArgs : EventArgs
+    public class PlainReadMSRFinishedEventArgs : EventArgs
     {
         PlainReadMSRResult _result;
         byte[] _track1;

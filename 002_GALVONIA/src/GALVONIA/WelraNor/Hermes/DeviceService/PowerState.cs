@@ -1,6 +1,6 @@
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal enum PowerState
+    public enum PowerState
     {
         POWEROFF,
         STANDBY,

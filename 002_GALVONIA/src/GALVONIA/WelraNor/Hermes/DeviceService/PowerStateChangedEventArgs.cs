@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
-    internal class PowerStateChangedEventArgs : EventArgs
+    public class PowerStateChangedEventArgs : EventArgs
     {
         private PowerState _powerState;
 

@@ -5,7 +5,7 @@ using GALVONIA.WelraNor.Utils.DataTypes;
 namespace GALVONIA.WelraNor.Hermes.FileIO
 {
     [Flags]
-    internal enum OpenFileMode: byte
+    public enum OpenFileMode: byte
     {
         Read            = 0x01,
         ReadWrite       = 0x03,
@@ -13,7 +13,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
         ReadWriteErase  = 0x07
     }
 
-    internal enum SeekOffsetType: byte
+    public enum SeekOffsetType: byte
     {
         BeginningOfFile = 0x01,
         CurrentPositionToLeft = 0x02,
@@ -40,7 +40,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
     }
 
     [Flags]
-    internal enum HermesFileObjectOwnerRights 
+    public enum HermesFileObjectOwnerRights 
     {
         None = 0x00,
         Execute = 0x01,
@@ -49,7 +49,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
     }
 
     [Flags]
-    internal enum ListFileObjectInfo
+    public enum ListFileObjectInfo
     {
         Minimum         = 0x00,
         Size            = 0x01,
@@ -64,7 +64,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
         Directory   = 0x02
     }
 
-    internal enum HermesFileObjectType
+    public enum HermesFileObjectType
     {
         File = 0x01,
         Directory = 0x02

@@ -6,7 +6,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
     /// <summary>
     /// Represents a file object.
     /// </summary>
-    internal struct HermesFileObject
+    public struct HermesFileObject
     {
         /// <summary>
         /// Name of the file object.
@@ -46,7 +46,7 @@ namespace GALVONIA.WelraNor.Hermes.FileIO
     /// <summary>
     /// Represents a list-file-object-info structure.
     /// </summary>
-    internal class ListOfFileObjects
+    public class ListOfFileObjects
     {
         private ListFileObjectInfo _listedFileObjectInfo;
         private HermesFileObject[] _fileObjects;

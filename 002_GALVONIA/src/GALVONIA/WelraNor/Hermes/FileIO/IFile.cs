@@ -3,7 +3,7 @@ using System.Collections.Generic;
 
 namespace GALVONIA.WelraNor.Hermes.FileIO
 {
-    internal interface IFile: IDisposable
+    public interface IFile: IDisposable
     {
         void Seek(SeekOffsetType offsetType, int offset);
         void Read(int length, ReadFileCallback callback, object callbackArg);

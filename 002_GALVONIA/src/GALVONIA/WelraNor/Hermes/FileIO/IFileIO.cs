@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.FileIO
 {
-    internal interface IFileIO
+    public interface IFileIO
     {
         void CopyFileToDevice(String localFile, String remoteFile);
         void CopyFileToDevice(String localFile, String remoteFile, CopyFileCallback callback, Object callbackArg

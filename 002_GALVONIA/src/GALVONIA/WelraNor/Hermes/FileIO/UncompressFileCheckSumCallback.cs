@@ -1,4 +1,4 @@
 namespace GALVONIA.WelraNor.Hermes.FileIO
 {
-    internal delegate void UncompressFileCheckSumCallback(int checksum);
+    public delegate void UncompressFileCheckSumCallback(int checksum);
 }

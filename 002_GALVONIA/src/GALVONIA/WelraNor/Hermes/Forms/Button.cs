@@ -20,7 +20,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
     /// <code source="Examples/CS/HermesDevice.cs" region="HermesExplicite" lang="CS"/>
     /// </example>
     [WidgetType(WidgetType.BUTTON)]
-    internal class Button : TextWidgetBase
+    public class Button : TextWidgetBase
     {
         #region Private fields
 

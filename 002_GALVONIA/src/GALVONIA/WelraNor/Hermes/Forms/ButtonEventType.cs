@@ -1,6 +1,6 @@
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-    internal enum ButtonEventType
+    public enum ButtonEventType
     {
         CLICK                   = 0x00,
         GESTURES                = 0x01,

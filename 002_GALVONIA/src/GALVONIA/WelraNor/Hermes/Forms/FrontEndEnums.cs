@@ -32,20 +32,20 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         POSTBACK_COMPLETE   = 0x50
     }
 
-    internal enum ListActionForButton
+    public enum ListActionForButton
     {
         ClearList,
         SendData,
         SendDataReset
     }
 
-    internal enum ExpandCollapseMode
+    public enum ExpandCollapseMode
     {
         HANDLE_CHILDREN,
         IGNORE_CHILDREN
     }
 
-    internal enum GestureType
+    public enum GestureType
     {
         CLICK       = 0x03,
         UP          = 0x04,
@@ -67,28 +67,28 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         PASSWORD= 0x01
     }
 
-    internal enum ScrollbarMode
+    public enum ScrollbarMode
     {
         HIDE,
         SHOW,
         AUTO
     }
 
-    internal enum HorizontalAlignment: byte
+    public enum HorizontalAlignment: byte
     {
         LEFT    = 0x00,
         CENTER  = 0x01,
         RIGHT   = 0x02
     }
 
-    internal enum VerticalAlignment: byte
+    public enum VerticalAlignment: byte
     {
         TOP     = 0x00,
         CENTER  = 0x01,
         BOTTOM  = 0x02
     }
 
-    internal enum AutowrapMode: byte
+    public enum AutowrapMode: byte
     {
         WORD        = 0x00,
         CHAR        = 0x01,
@@ -133,7 +133,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
         NO =    0x08                        
     }
 
-    internal enum MessageBoxButtons: byte
+    public enum MessageBoxButtons: byte
     {
         OKAY = 0x01,
         OKAY_CANCEL = 0x03,

@@ -4,7 +4,7 @@ using GALVONIA.WelraNor.Utils;
 
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-    internal interface IWidget
+    public interface IWidget
     {
         IWidgetContainer Parent { get; }
     }

@@ -1,6 +1,6 @@
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-    internal interface IWidgetContainer: IWidget
+    public interface IWidgetContainer: IWidget
     {
         void AddChild(Widget widget);
         void RemoveChild(Widget widget);

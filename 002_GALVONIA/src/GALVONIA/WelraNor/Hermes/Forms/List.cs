@@ -15,7 +15,7 @@ using GALVONIA.WelraNor.Xml;
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
     [WidgetType(WidgetType.LIST)]
-    internal partial class List : Widget {
+    public partial class List : Widget {
 
         #region Nested types
 

@@ -6,7 +6,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 	/// <summary>
 	/// A mapping between a button and a <see cref="ListActionForButton"/>.
 	/// </summary>
-	internal class ListActionButton
+	public class ListActionButton
 	{
 		private Button _widget;
 		private ListActionForButton _action;

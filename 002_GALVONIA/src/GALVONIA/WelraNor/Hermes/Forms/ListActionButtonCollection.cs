@@ -6,7 +6,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 	/// <summary>
 	/// A collection of <see cref="ListActionButton"/>s.
 	/// </summary>
-	internal class ListActionButtonCollection
+	public class ListActionButtonCollection
 	{
 		private List _parent;
 		private System.Collections.Generic.List<ListActionButton> _buttonActions = new System.Collections.Generic.List<ListActionButton>();

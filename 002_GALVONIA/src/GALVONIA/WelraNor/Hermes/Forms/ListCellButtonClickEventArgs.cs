@@ -5,7 +5,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 	/// <summary>
 	/// A special <see cref="GALVONIA.WelraNor.Hermes.Forms.ListCellEventArgs"/> for special buttons in lists.
 	/// </summary>
-	internal class ListCellButtonClickEventArgs : ListCellEventArgs
+	public class ListCellButtonClickEventArgs : ListCellEventArgs
 	{
 		private readonly Point _location;
 

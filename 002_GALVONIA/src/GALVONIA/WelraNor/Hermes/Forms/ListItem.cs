@@ -5,7 +5,7 @@ using GALVONIA.WelraNor.Hermes.Data;
 
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-    internal class ListItem : IRecord
+    public class ListItem : IRecord
     {
         private readonly Record _record;
         private readonly ListGroup _childGroup = new ListGroup(-1);

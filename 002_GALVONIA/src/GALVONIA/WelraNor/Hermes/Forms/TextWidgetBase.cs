@@ -7,7 +7,7 @@ using GALVONIA.Utils;
 
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-    internal abstract class TextWidgetBase : Widget
+    public abstract class TextWidgetBase : Widget
     {
         private static Logger _logger = LogManager.GetLogger("GALVONIA.WelraNor.Hermes.Forms.WidgetWithText");
 

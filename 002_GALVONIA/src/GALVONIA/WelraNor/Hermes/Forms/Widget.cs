@@ -12,7 +12,7 @@ using GALVONIA.Utils;
 
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-	internal abstract class Widget : IWidget
+	public abstract class Widget : IWidget
 	{
 		#region Constants
 		internal const string INITIAL_STYLE = "Default";

@@ -327,7 +327,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 }
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-	internal class EventFromInvalidListItemEventArgs : EventArgs
+	public class EventFromInvalidListItemEventArgs : EventArgs
 	{
 		private readonly int _groupId;
 
@@ -346,7 +346,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 }
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-	internal class Gesture
+	public class Gesture
 	{
 		private readonly GestureType _type;
 
@@ -848,7 +848,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 }
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-	internal class ListCellEventArgs : EventArgs
+	public class ListCellEventArgs : EventArgs
 	{
 		private readonly IRecord _item;
 
@@ -885,7 +885,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 }
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-	internal class ListCellRegionClickEventArgs : ListCellButtonClickEventArgs
+	public class ListCellRegionClickEventArgs : ListCellButtonClickEventArgs
 	{
 		private readonly int _region;
 
@@ -905,7 +905,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
 }
 namespace GALVONIA.WelraNor.Hermes.Forms
 {
-	internal class ListCellRegionGestureEventArgs : ListCellGestureEventArgs
+	public class ListCellRegionGestureEventArgs : ListCellGestureEventArgs
 	{
 		private readonly int _region;
 

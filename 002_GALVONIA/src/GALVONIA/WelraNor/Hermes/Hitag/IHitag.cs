@@ -2,13 +2,13 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Hitag
 {
-    internal enum Mode
+    public enum Mode
     {
         Hitag1 = 0x01,
         Classic = 0x02
     }
 
-    internal enum ReadHitagResult
+    public enum ReadHitagResult
     {
         Successfull,
         Timeout,
@@ -16,7 +16,7 @@ namespace GALVONIA.WelraNor.Hermes.Hitag
         IoError
     }
 
-    internal interface IHitag
+    public interface IHitag
     {
         void ReadHitag(Mode mode, Byte timeout);
         void ReadHitag(Mode mode, int timeout);

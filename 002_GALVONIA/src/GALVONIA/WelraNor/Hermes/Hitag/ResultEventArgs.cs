@@ -7,7 +7,7 @@ namespace GALVONIA.WelraNor.Hermes.Hitag
     /// The Result event of a Hitag Read command. This command is
     /// fired when a Hitag was read or an error occurred.
     /// </summary>
-    class ResultEventArgs : EventArgs
+    public class ResultEventArgs : EventArgs
     {
         public ResultEventArgs(ReadHitagResult result, byte[] hitagData)
         {

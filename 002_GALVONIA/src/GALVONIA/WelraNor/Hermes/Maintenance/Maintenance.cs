@@ -9,7 +9,7 @@ namespace GALVONIA.WelraNor.Hermes.Maintenance
     /// <summary>
     /// Contains all event arguments for SetupExited event.
     /// </summary>
-    internal class SetupExitedEventArgs : EventArgs
+    public class SetupExitedEventArgs : EventArgs
     {
         private SetupExitMode exitMode;
         private bool clientRestarts;
@@ -133,7 +133,7 @@ namespace GALVONIA.WelraNor.Hermes.Maintenance
     /// <summary>
     /// Contains all event arguments for ReceivedMessage event.
     /// </summary>
-    internal class ReceivedMessageEventArgs : EventArgs
+    public class ReceivedMessageEventArgs : EventArgs
     {
         private string message = String.Empty;
 

@@ -19,14 +19,14 @@ using GALVONIA.WelraNor.Hermes.StorageCapacity;
 
 namespace GALVONIA.WelraNor.Hermes.Maintenance
 {
-  interface ISetup
+  public interface ISetup
   {
     void ShowSetup(SetupDialog dialog);
     void HideSetup();
     event EventHandler<SetupExitedEventArgs> SetupExited;
   }
 
-  enum SetupDialog : int
+  public enum SetupDialog : int
   {
     // ########################################################################
     // NORMAL SETUP: Messaging allowed
@@ -102,7 +102,7 @@ namespace GALVONIA.WelraNor.Hermes.Maintenance
     ExtendedSetupTouchCalibration
   }
 
-  enum SetupExitMode : int
+  public enum SetupExitMode : int
   {
     /// <summary>
     /// User pressed CANCEL button in dialog

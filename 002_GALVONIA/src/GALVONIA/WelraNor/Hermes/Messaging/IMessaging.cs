@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Messaging
 {
-  interface IMessaging
+  public interface IMessaging
   {
     /// <summary>
     /// activates messaging on the terminal (receive message and send pre defined

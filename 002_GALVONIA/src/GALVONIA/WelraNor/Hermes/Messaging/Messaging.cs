@@ -13,7 +13,7 @@ namespace GALVONIA.WelraNor.Hermes.Messaging
     /// <summary>
     /// Encapsulates the data and flags of a message.
     /// </summary>
-    internal class Message
+    public class Message
     {
         private GALVONIA.WelraNor.Devices.Hermes.HermesDevice _device;
         private string _text;
@@ -120,7 +120,7 @@ namespace GALVONIA.WelraNor.Hermes.Messaging
     /// <summary>
     /// Contains all arguments for the MessageAcknowledged event of the messaging servive.
     /// </summary>
-    internal class MessageAcknowledgedEventArgs : EventArgs
+    public class MessageAcknowledgedEventArgs : EventArgs
     {
         private readonly Message _message;
 
@@ -185,7 +185,7 @@ namespace GALVONIA.WelraNor.Hermes.Messaging
     /// <summary>
     /// Contains all arguments for the ReceivedMessage event of the messaging service.
     /// </summary>
-    internal class ReceivedMessageEventArgs : EventArgs
+    public class ReceivedMessageEventArgs : EventArgs
     {
         private readonly IHermesDevice _sender;
         private readonly string _message;

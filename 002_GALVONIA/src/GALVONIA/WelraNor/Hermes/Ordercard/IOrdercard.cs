@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Ordercard
 {
-  interface IOrdercard : IDisposable
+  public interface IOrdercard : IDisposable
   {
     event EventHandler<ResultEventArgs> ResultReceived;
 

@@ -7,7 +7,7 @@ namespace GALVONIA.WelraNor.Hermes.Ordercard
     /// <summary>
     /// Contains all event arguments of the ResultReceived event;
     /// </summary>
-    internal class ResultEventArgs : EventArgs
+    public class ResultEventArgs : EventArgs
     {
         /// <summary>
         /// Creates a new ResultEventArgs object

@@ -2,9 +2,9 @@ using GALVONIA.WelraNor.Hermes.FileIO;
 
 namespace GALVONIA.WelraNor.Hermes.Resources
 {
-  delegate void ProgressDelegate(int percent);
+  public delegate void ProgressDelegate(int percent);
 
-  interface IResources
+  public interface IResources
   {
     RecordDefinitions RecordDefinitions
     {

@@ -2,7 +2,7 @@ using System;
 
 namespace GALVONIA.WelraNor.Hermes.Resources
 {
-    internal class Image
+    public class Image
     {
         private int _id;
         internal Image(int id)

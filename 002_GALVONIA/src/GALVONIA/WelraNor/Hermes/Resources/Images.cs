@@ -5,7 +5,7 @@ using System.Globalization;
 
 namespace GALVONIA.WelraNor.Hermes.Resources
 {
-    internal class Images
+    public class Images
     {
         internal Images(ResourcesPathInfo resInfo)
         {

@@ -5,7 +5,7 @@ using System.Xml;
 
 namespace GALVONIA.WelraNor.Hermes.Resources
 {
-    internal class KeyboardDefinition
+    public class KeyboardDefinition
     {
         #region KeyboardDefinition.xml tag names
 

@@ -3,7 +3,7 @@ using System.IO;
 
 namespace GALVONIA.WelraNor.Hermes.Resources
 {
-    internal class KeyboardDefinitions
+    public class KeyboardDefinitions
     {
         internal KeyboardDefinitions(ResourcesPathInfo resInfo)
         {

@@ -5,7 +5,7 @@ using GALVONIA.WelraNor.Hermes.Data;
 
 namespace GALVONIA.WelraNor.Hermes.Resources
 {
-    internal class RecordDefinitions
+    public class RecordDefinitions
     {
         private ResourcesPathInfo _resInfo;
 
