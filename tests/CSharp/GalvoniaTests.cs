@@ -151,6 +151,33 @@ namespace Backend.Tests
             }
         }
 
+        // A type 0 telegram the host builds (DLE STX, DLE doubled, DLE ETX, CRC) is read back by the serial framer:
+        // same serial number, instruction, number and data.
+        [Fact]
+        public void Type0TelegramIsFramedAndReadBack()
+        {
+            var tele = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateTelegramType0(0x1234, GALVONIA.WelraNor.Utils.Type0_Instruction.HOST_LOGIN_INSTR);
+            tele.TelegramNumber = 7;
+            tele.TelegramData = new byte[] { 0x01, 0x10, 0x02, 0x10, 0x10, 0x03 };
+            byte[] frame = tele.BuildTelegram();
+
+            var framer = new GALVONIA.WelraNor.ProtocolLayer.ProtocolFramer20("ttyNONE", 115200);
+            GALVONIA.WelraNor.Utils.ITelegramType0 back = null;
+            framer.ReceivedData += (sender, e) => back = e.Telegram;
+            framer.ProcessReceivedData(frame, 0, frame.Length);
+
+            Assert.NotNull(back);
+            Assert.Equal(0x1234, back.SerialNumber);
+            Assert.Equal(GALVONIA.WelraNor.Utils.Type0_Instruction.HOST_LOGIN_INSTR, back.Instruction);
+            Assert.Equal(7, back.TelegramNumber);
+            Assert.Equal(new byte[] { 0x01, 0x10, 0x02, 0x10, 0x10, 0x03 }, back.TelegramData);
+
+            frame[frame.Length - 1] ^= 0xFF;
+            back = null;
+            framer.ProcessReceivedData(frame, 0, frame.Length);
+            Assert.Null(back);
+        }
+
         [Fact]
         public void ProtocolHeaderReadsOptionsAndRejectsUnterminatedPackets()
         {

@@ -46,7 +46,7 @@ namespace GALVONIA.WelraNor.Utils
     }
 
     /// <summary>Instructions of a type 0 telegram (the values of TelegramType0.Instructions).</summary>
-    enum Type0_Instruction : byte
+    enum Type0_Instruction
     {
         HERMES_DATA_INSTR = 0x08,
         ASCII_SCREEN_INSTR = 0x10,
