@@ -7,6 +7,9 @@ using System.Text;
 using System.Threading;
 using Com.Fenvivia.Danube.Systemcenteragent.Protobuf;
 using GALVONIA.Ethernet;
+using GALVONIA.WelraNor.Special.Interop;
+using GALVONIA.WelraNor.Special.Interop.CommonObject;
+using System.Threading.Tasks;
 using ProtoBuf;
 using Xunit;
 
@@ -97,6 +100,82 @@ namespace Backend.Tests
                 deviceTcp.Stop();
                 host.Close();
             }
+        }
+
+        // The comm server (042's service starts it so) opens its IPC port and registers its remoting objects; a
+        // client reaches "GALVONIA_Server.rem" over that port, as the 64 bit wrapper does, and asks its version;
+        // then the classic client has it open the Hermes port, which answers a handheld's hello on loopback.
+        [Fact]
+        public void CommServerStartsAndAnswersARequestOverIpc()
+        {
+            CommServer server = CommServer.GetInstance();
+            server.Init();
+            try
+            {
+                var ask = Task.Run(() => GALVONIA.WelraNor.Special.Interop.Remoting.Client.Factory.GetServer().ServerVersion);
+                Assert.True(ask.Wait(TimeoutMs), "the comm server did not answer");
+                Assert.Equal(typeof(CommServer).Assembly.GetName().Version, ask.Result);
+
+                // The OCX's client asks the server (over IPC) to open the Hermes ethernet port; a handheld on this
+                // machine then says HELLO_HOST there and the server answers with its name.
+                int hermesPort;
+                using (var probe = new UdpClient(new IPEndPoint(IPAddress.Loopback, 0)))
+                    hermesPort = ((IPEndPoint)probe.Client.LocalEndPoint).Port;
+                var client = new GALVONIA.WelraNor.Special.Interop.Remoting.ClassicRemotingClient();
+                try
+                {
+                    var open = Task.Run(() =>
+                    {
+                        client.Connect();
+                        client.Open(new ClassicConnectParams { comPort = "", hermesPort = hermesPort });
+                    });
+                    Assert.True(open.Wait(TimeoutMs), "the comm server did not open");
+
+                    using (var device = new UdpClient(new IPEndPoint(IPAddress.Loopback, 0)))
+                    {
+                        device.Client.ReceiveTimeout = TimeoutMs;
+                        SendText(device, new IPEndPoint(IPAddress.Loopback, hermesPort), "HELLO_HOST\nName=DEV7\nProtocols=HERMESTCP\n\n");
+                        var from = new IPEndPoint(IPAddress.Any, 0);
+                        string hello = Encoding.ASCII.GetString(device.Receive(ref from));
+                        Assert.Equal("HELLO_CLIENT\nName=" + Environment.MachineName + "\nProtocol=HERMESTCP\n\n", hello);
+                    }
+                }
+                finally
+                {
+                    client.Dispose();
+                }
+            }
+            finally
+            {
+                server.Dispose();
+            }
+        }
+
+        // A type 0 telegram the host builds (DLE STX, DLE doubled, DLE ETX, CRC) is read back by the serial framer:
+        // same serial number, instruction, number and data.
+        [Fact]
+        public void Type0TelegramIsFramedAndReadBack()
+        {
+            var tele = GALVONIA.WelraNor.ProtocolLayer.ProtocolFactory.CreateTelegramType0(0x1234, GALVONIA.WelraNor.Utils.Type0_Instruction.HOST_LOGIN_INSTR);
+            tele.TelegramNumber = 7;
+            tele.TelegramData = new byte[] { 0x01, 0x10, 0x02, 0x10, 0x10, 0x03 };
+            byte[] frame = tele.BuildTelegram();
+
+            var framer = new GALVONIA.WelraNor.ProtocolLayer.ProtocolFramer20("ttyNONE", 115200);
+            GALVONIA.WelraNor.Utils.ITelegramType0 back = null;
+            framer.ReceivedData += (sender, e) => back = e.Telegram;
+            framer.ProcessReceivedData(frame, 0, frame.Length);
+
+            Assert.NotNull(back);
+            Assert.Equal(0x1234, back.SerialNumber);
+            Assert.Equal(GALVONIA.WelraNor.Utils.Type0_Instruction.HOST_LOGIN_INSTR, back.Instruction);
+            Assert.Equal(7, back.TelegramNumber);
+            Assert.Equal(new byte[] { 0x01, 0x10, 0x02, 0x10, 0x10, 0x03 }, back.TelegramData);
+
+            frame[frame.Length - 1] ^= 0xFF;
+            back = null;
+            framer.ProcessReceivedData(frame, 0, frame.Length);
+            Assert.Null(back);
         }
 
         [Fact]

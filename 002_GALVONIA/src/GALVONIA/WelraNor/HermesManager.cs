@@ -8,9 +8,9 @@ using GALVONIA.WelraNor.Hermes;
 
 namespace GALVONIA.WelraNor
 {
-    class HermesManager
+    public class HermesManager
     {
-        private static Logger _logger = LogManager.GetLogger(typeof(GALVONIA.WelraNor.Hermes.HermesManager).ToString());
+        private static Logger _logger = LogManager.GetLogger(typeof(HermesManager).ToString());
 
         private IDeviceRepository _devRepo;
 
