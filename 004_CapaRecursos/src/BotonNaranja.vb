@@ -9,6 +9,15 @@ Public Class BotonNaranja : Inherits UserControl
     Public Enum TipoEstiloVisual
         Naranja
         Gris
+        ' Styles named by the callers of 046; they draw with the current images.
+        Claro
+        Azul
+        Transparente
+        Redondeado
+        ConEfectoDeProfundidad
+        NuevaValoracion
+        Personalizado
+        Secundario
     End Enum
     Private xEstiloVisual As TipoEstiloVisual = TipoEstiloVisual.Naranja
     ''' <summary>
@@ -56,6 +65,52 @@ Public Class BotonNaranja : Inherits UserControl
         CursorFinHorizontal = 16
         CursorInicioVertical = 17
         CursorFinVertical = 18
+        ' Names used by the callers of 046: the same icon as the value they stand for...
+        Ninguno = 0
+        Nada = 0
+        Sin_Icono = 0
+        Ok = 1
+        Check = 1
+        Confirm = 1
+        Aplicar = 1
+        Boton_Aceptar = 1
+        aceptarNaranja = 1
+        Aspa = 2
+        No = 2
+        XCancelar = 2
+        ic_cancel = 2
+        Boton_Cancelar = 2
+        cancelarNaranja = 2
+        Cerrar = 3
+        SalirPrograma = 3
+        Interrogacion = 4
+        FlechaArriba = 11
+        FlechaNaranjaArriba = 11
+        SubirLista = 11
+        FlechaAbajo = 12
+        FlechaNaranjaAbajo = 12
+        BajarLista = 12
+        Derecha = 13
+        DerechaNaranja = 13
+        FlechaDcha = 13
+        Izquierda = 14
+        IzquierdaNaranja = 14
+        Atras = 14
+        FlechaArribaDoble = 17
+        FlechaAbajoDoble = 18
+        ' ...and those with no icon of their own here (drawn without one).
+        Adelanta = 100
+        Anadir
+        Borrar
+        ConfigImpresion
+        Eliminar
+        Flecha
+        GUARDAR
+        Imprimir
+        Insertar
+        Pasar
+        mas
+        menos
     End Enum
     Private xIcono As IconoBoton = IconoBoton.SinIcono     ' ICONO DEL BOTON
 

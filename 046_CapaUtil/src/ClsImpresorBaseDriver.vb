@@ -49,7 +49,7 @@ Public MustInherit Class ClsImpresorBaseDriver
                     CMRTF.PrintElementoImpresion(Me.gPagina, Elemento)
                 Else
                     Dim sf As New StringFormat
-                    If .zTipoMultiline = zModImpresionDeclaracions.enumTipoMultiline.UnaLinea Then
+                    If .zTipoMultiline = zModImpresionDeclaracions.enumTipoMultiline.NoMultiLine Then
                         sf.FormatFlags = StringFormatFlags.MeasureTrailingSpaces Or StringFormatFlags.NoWrap
                         sf.Trimming = StringTrimming.None
                         ' Single-line text never wraps. The box is widened to the measured text

@@ -8,8 +8,8 @@ Public Class ClsSelectorDisenyosCocina
     ''' </summary>
     Protected Overrides Function CrearDisenyosPorDefecto() As Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)
         Return New Dictionary(Of zModImpresionDeclaracions.enumMascaraNombreDisenyo, MascDisenyos)() From {
-            {zModImpresionDeclaracions.enumMascaraNombreDisenyo.MONITOR_Cocina, New MascDisenyos("MONMAT", "MONDRV", 5)},
-            {zModImpresionDeclaracions.enumMascaraNombreDisenyo.MONITOR_Cocina_Abono, New MascDisenyos("MONDRV", 5)}
+            {zModImpresionDeclaracions.enumMascaraNombreDisenyo.MONMAT, New MascDisenyos("MONMAT", "MONDRV", 5)},
+            {zModImpresionDeclaracions.enumMascaraNombreDisenyo.MONDRV, New MascDisenyos("MONDRV", 5)}
         }
     End Function
 End Class

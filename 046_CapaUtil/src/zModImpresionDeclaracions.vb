@@ -210,6 +210,13 @@ Public Module zModImpresionDeclaracions
         HOTEL_BIENVENIDA_EXTENDIDO = 506
         HOTEL_COMPROBANTE_ENTREGA_CUENTA = 507
         HOTEL_HTML_INFORESERVA_CONFIRMADA = 550
+        ' Masks FormDisenyo and FormCampoAsociado name that had no member:
+        TMESPEC = 600
+        TIPDRV = 601
+        PMODRV = 602
+        EMPDRV = 603
+        TPAVALRV = 604
+        REMESRV = 605
     End Enum
 
     Public Enum enumTipoCondicion As Short
