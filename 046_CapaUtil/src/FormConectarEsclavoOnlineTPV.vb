@@ -137,7 +137,7 @@ Public Class FormConectarEsclavoOnlineTPV
             ' The row uses fixed ports 60011, 9011 and 9021. The remaining fields come straight
             ' from the text boxes, which Validar_campos has already checked.
             Dim ConexRemota As DsConexionesRemotas.ConexionesRemotasRow = dsConexion.ConexionesRemotas.AddConexionesRemotasRow(1, txt_descripcion.Text, txt_rutadatos.Text, 60011, txt_rutaservidor.Text, 9011, txt_instancia.Text, txt_usuario.Text, txt_password.Text, 9021, 0)
-            Dim cnxRemota As zClsAplicacion.ConexRenverel = New zClsAplicacion.ConexRenverel(ConexRemota)
+            Dim cnxRemota As zClsAplicacion.ConexBdp = New zClsAplicacion.ConexBdp(ConexRemota)
 
             If ConexRemota Is Nothing Then
                 Return Traduc(19611)
@@ -200,7 +200,7 @@ Public Class FormConectarEsclavoOnlineTPV
             Return Traduc(5192)
         End If
 
-        If Not zClsAplicacion.ConexRenverel.EsFormatoMaquinaLanRemota(txt_rutadatos.Text) OrElse Not zClsAplicacion.ConexRenverel.EsFormatoMaquinaLanRemota(txt_rutaservidor.Text) Then
+        If Not zClsAplicacion.ConexBdp.EsFormatoMaquinaLan(txt_rutadatos.Text) OrElse Not zClsAplicacion.ConexBdp.EsFormatoMaquinaLan(txt_rutaservidor.Text) Then
             Return Traduc(5182)
         End If
 

@@ -44,7 +44,7 @@ Partial Public Class zClsAplicacion
             Private Function CadenaConexionSeguridadIxverenda(ByVal NombreBBDD As String) As String
                 ' The tcp: prefix forces the TCP protocol, with the port after a comma; for
                 ' example, a host SRV and port 1433 give "Data Source=tcp:SRV,1433".
-                Return String.Format("Data Source=tcp:{0},{1};Initial Catalog={2};Ixverented Security = True; Pooling=True", Maquina, PuertoConexion, NombreBBDD)
+                Return String.Format("Data Source=tcp:{0},{1};Initial Catalog={2};{3}; Pooling=True", Maquina, PuertoConexion, NombreBBDD, If(String.IsNullOrEmpty(Usuario), "Integrated Security = True", String.Format("User ID={0};Password={1}", Usuario, Password)))
             End Function
 
 

@@ -394,7 +394,7 @@ Partial Public Class zClsAplicacion
 
             ' Simple recovery keeps the SQL Server transaction log small during the mass inserts.
             ' It is switched back to full at the end, before the database is swapped in.
-            If Not Cfin.SetRecoveryLog(ConexRenverel.TipoRecoveryLog.SIMPLE, IndexConversion) Then
+            If Not Cfin.SetRecoveryLog(ConexBdp.TipoRecoveryLog.SIMPLE, IndexConversion) Then
 
                 R = Traducs.Traducs.Traduc(6239) 'TRADUC: "Error al poner la base de datos final en recovery por simple"
                 Return R
@@ -492,7 +492,7 @@ Partial Public Class zClsAplicacion
             End If
 
             ' esperar a que se permita pasar a full
-            If Not Cfin.SetRecoveryLog(ConexRenverel.TipoRecoveryLog.FULL, IndexConversion) Then
+            If Not Cfin.SetRecoveryLog(ConexBdp.TipoRecoveryLog.FULL, IndexConversion) Then
 
                 R = Traducs.Traducs.Traduc(6261) 'TRADUC: "Error al pasar a full la base de datos de salida"
                 Return R
