@@ -193,7 +193,8 @@ Partial Public Class zClsAplicacion
         End Function
 
         ''' <summary>
-        ''' Drops the database of IndiceBD if it is there and creates it empty; "" or the error.
+        ''' Drops the database of IndiceBD if it is there and restores the structure backup
+        ''' (Sql.CrearEstructuraSQL) under its name; "" or the error.
         ''' </summary>
         Public Function CrearEstructuraBD(IndiceBD As Integer) As String
             Dim nombre As String = NombreBD(IndiceBD)
@@ -201,11 +202,13 @@ Partial Public Class zClsAplicacion
                 Dim e As String = New zClsHerramientasSQL().EliminarBD(nombre, ConexSql.CadenaConexionMaster)
                 If e <> "" Then Return e
             End If
-            Return EjecutarEnMaster("CREATE DATABASE [" & Replace(nombre, "]", "]]") & "]")
+            Dim r As Sql.EnumSqlnotif = Sql.CrearEstructuraSQL(Nothing, nombre)
+            If r <> Sql.EnumSqlnotif.CreacionBDOk Then Return r.ToString
+            Return ""
         End Function
 
         Public Function CrearEstructuraSQL() As Boolean
-            Return CrearEstructuraBD(-1) = ""
+            Return Sql.CrearEstructuraSQL(Nothing, BaseDatosConexion) = Sql.EnumSqlnotif.CreacionBDOk
         End Function
 
         Private Function FicheroDatosBD() As String

@@ -125,8 +125,8 @@ Partial Public Class zClsAplicacion
                     ' - Si es una conexión real puede haber varias alternativas
                     ' - Si es temporal, el objeto (SqlActual) ya será la local (FixingDatabase())
                     OcultarSplash()
-                    Dim resultado As IGestorReconexion.resultadoOnline = GestorReconexion.Mostrar_OnlineObligatorio(mensaje, ConexActiva.DescripcionConexion)
-                    If resultado = IGestorReconexion.resultadoOnline.Salir Then
+                    Dim resultado As IGestorReconexion.resultado = GestorReconexion.Mostrar_OnlineObligatorio(mensaje, ConexActiva.DescripcionConexion)
+                    If resultado = IGestorReconexion.resultado.Cancelar Then
                         ' The returned text is non-empty, so the caller treats leaving as a failed
                         ' start.
                         Return TRADUCC.Traduc(6325)

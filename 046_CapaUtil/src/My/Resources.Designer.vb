@@ -34,9 +34,9 @@ Namespace My.Resources
                 Return CType(ResourceManager.GetObject("FSUSDemo080"), System.Drawing.Bitmap)
             End Get
         End Property
-        Friend ReadOnly Property LorberiaApp() As System.Drawing.Bitmap
+        Friend ReadOnly Property LorberiaApp() As System.Drawing.Icon
             Get
-                Return CType(ResourceManager.GetObject("LorberiaApp"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("LorberiaApp"), System.Drawing.Icon)
             End Get
         End Property
         Friend ReadOnly Property RENVEREL_logo_med() As System.Drawing.Bitmap
@@ -54,9 +54,9 @@ Namespace My.Resources
                 Return CType(ResourceManager.GetObject("TSDDemo080"), System.Drawing.Bitmap)
             End Get
         End Property
-        Friend ReadOnly Property bdpappnew() As System.Drawing.Bitmap
+        Friend ReadOnly Property bdpappnew() As System.Drawing.Icon
             Get
-                Return CType(ResourceManager.GetObject("bdpappnew"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("bdpappnew"), System.Drawing.Icon)
             End Get
         End Property
         Friend ReadOnly Property ic_error() As System.Drawing.Bitmap
