@@ -48,6 +48,8 @@ namespace Infragistics.Win
         public Alpha BackColorAlpha { get; set; }
         public Alpha ForegroundAlpha { get; set; }
         public int AlphaLevel { get; set; }
+        public void ResetAlphaLevel() { AlphaLevel = 0; }
+        public Color BorderColor3DBase { get; set; }
         public TextTrimming TextTrimming { get; set; }
         public Image ImageBackground { get; set; }
         public ImageBackgroundStyle ImageBackgroundStyle { get; set; }

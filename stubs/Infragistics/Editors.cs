@@ -59,6 +59,26 @@ namespace Infragistics.Win
         public int SelectionStart { get { return Owner == null ? 0 : Owner.SelectionStart; } set { if (Owner != null) Owner.SelectionStart = value; } }
         public int SelectionLength { get { return Owner == null ? 0 : Owner.SelectionLength; } set { if (Owner != null) Owner.SelectionLength = value; } }
         public void SelectAll() { Owner?.SelectAll(); }
+        public bool SupportsSelectableText { get { return Owner != null; } }
+        public string SelectedText
+        {
+            get
+            {
+                string t = CurrentEditText ?? string.Empty;
+                int s = Math.Min(Math.Max(0, SelectionStart), t.Length);
+                return t.Substring(s, Math.Min(Math.Max(0, SelectionLength), t.Length - s));
+            }
+        }
+        /// <summary>The element being edited: the owning control's bounds while it edits, else null.</summary>
+        public UIElement ElementBeingEdited
+        {
+            get
+            {
+                var c = Owner as System.Windows.Forms.Control;
+                return c != null && IsInEditMode ? new UIElement { Rect = c.Bounds } : null;
+            }
+        }
+        public void Dispose() { Owner = null; }
         public bool ExitEditMode(bool forceExit, bool applyChanges) { return Owner == null || Owner.ExitEditMode(forceExit, applyChanges); }
     }
 

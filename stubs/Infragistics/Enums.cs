@@ -72,6 +72,7 @@ namespace Infragistics.Win.UltraWinGrid
     public enum RowFilterAction { AppearanceAndRowHiding, HideFilteredOutRows }
     public enum RowFilterMode { AllRowsInBand }
     public enum RowLayoutSizing { None }
+    public enum ColScrollAction { PageLeft, PageRight }
     public enum RowScrollAction { Bottom, First, Last, LastRow, LastRowInGrid, LineDown, LineUp, PageDown, PageUp, Top }
     public enum RowSelectorHeaderStyle { ColumnChooserButton, None, SeparateElement }
     public enum RowSizing { AutoFixed, Fixed, Free }

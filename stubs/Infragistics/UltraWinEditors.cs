@@ -24,6 +24,8 @@ namespace Infragistics.Win.UltraWinEditors
         private Appearance appearance;
         public AppearanceBase Appearance { get { return appearance ?? (appearance = new Appearance()); } set { appearance = value as Appearance; } }
         public int Width { get; set; }
+        public UIElementButtonStyle ButtonStyle { get; set; }
+        public void Dispose() { appearance?.Dispose(); appearance = null; }
     }
 
     public class EditorButtonsCollection : CollectionBase

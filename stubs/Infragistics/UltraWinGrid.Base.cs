@@ -86,6 +86,7 @@ namespace Infragistics.Win.UltraWinGrid
         public RowsCollection Rows { get; }
         public Selected Selected { get; }
         public AppearanceBase Appearance { get { return appearance.Value; } set { appearance.Value = value; } }
+        public void ResetAppearance() { appearance.Value = new Appearance(); }
         public UltraCalcManager CalcManager { get; set; }
         public TextRenderingMode TextRenderingMode { get; set; }
         public bool UseAppStyling { get; set; }

@@ -127,7 +127,11 @@ namespace Infragistics.Win.UltraWinGrid
     }
     public delegate void BeforeSummaryDialogEventHandler(object sender, BeforeSummaryDialogEventArgs e);
 
-    public class BeforeColumnChooserDisplayedEventArgs : CancelEventArgs { }
+    public class BeforeColumnChooserDisplayedEventArgs : CancelEventArgs
+    {
+        public BeforeColumnChooserDisplayedEventArgs(System.Windows.Forms.Form dialog) { Dialog = dialog; }
+        public System.Windows.Forms.Form Dialog { get; }
+    }
     public delegate void BeforeColumnChooserDisplayedEventHandler(object sender, BeforeColumnChooserDisplayedEventArgs e);
 
     public class RowSelectedEventArgs : EventArgs

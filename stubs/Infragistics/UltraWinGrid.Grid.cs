@@ -193,6 +193,15 @@ namespace Infragistics.Win.UltraWinGrid
             return -1;
         }
 
+        /// <summary>Scrolls the view so the column's cells show.</summary>
+        internal void ScrollColumnIntoView(UltraGridColumn column)
+        {
+            int c = shownColumns.IndexOf(column);
+            if (c >= 0 && c < view.ColumnCount && view.Columns[c].Visible && !view.Columns[c].Frozen)
+                try { view.FirstDisplayedScrollingColumnIndex = c; } catch (InvalidOperationException) { }
+        }
+        /// <summary>The text box of the cell being edited, if the view shows one.</summary>
+        internal TextBoxBase EditingTextBox { get { return view.EditingControl as TextBoxBase; } }
         internal UltraGridRow ViewRow(int index) { return index >= 0 && index < shown.Count ? shown[index] : null; }
         internal int ViewIndexOf(UltraGridRow row) { return row == null ? -1 : shown.IndexOf(row); }
         private UltraGridCell ViewCell(int row, int column)
@@ -493,6 +502,16 @@ namespace Infragistics.Win.UltraWinGrid
         public UltraGridPrintDocument(IContainer container) { container?.Add(this); }
         public UltraGrid Grid { get; set; }
         public ColorRenderMode PrintColorStyle { get; set; }
+        public PrintHeader Header { get; } = new PrintHeader();
+    }
+
+    /// <summary>The page header the print document is given (text, border, margins).</summary>
+    public class PrintHeader
+    {
+        public string TextLeft { get; set; }
+        public string TextCenter { get; set; }
+        public UIElementBorderStyle BorderStyle { get; set; }
+        public System.Drawing.Printing.Margins Margins { get; } = new System.Drawing.Printing.Margins(0, 0, 0, 0);
     }
 }
 

@@ -34,6 +34,12 @@ namespace Infragistics.Win.UltraWinGrid
         public System.Windows.Forms.Control EditorControlResolved { get { return Column.EditorControl; } }
         public bool IsInEditMode { get { return Row.Grid != null && Row.Grid.ActiveCell == this && Row.Grid.IsInEditMode; } }
         public bool Activated { get { return Row.Grid != null && Row.Grid.ActiveCell == this; } }
+        /// <summary>True once the cell's row has left the grid's rows.</summary>
+        public bool Disposed { get { return Row.ParentCollection == null || !Row.ParentCollection.Contains(Row); } }
+        private System.Windows.Forms.TextBoxBase EditBox { get { return IsInEditMode ? (Row.Grid as UltraGrid)?.EditingTextBox : null; } }
+        public int SelStart { get { var b = EditBox; return b == null ? 0 : b.SelectionStart; } set { var b = EditBox; if (b != null) b.SelectionStart = value; } }
+        public string SelText { get { var b = EditBox; return b == null ? string.Empty : b.SelectedText; } set { var b = EditBox; if (b != null) b.SelectedText = value; else Value = value; } }
+        public void SelectAll() { EditBox?.SelectAll(); }
 
         /// <summary>True when the cell can be edited: neither it, its column nor the grid forbid it.</summary>
         public bool CanEnterEditMode
@@ -173,6 +179,16 @@ namespace Infragistics.Win.UltraWinGrid
         public bool IsActiveRow { get { return Activated; } }
         public Activation Activation { get; set; }
         public AppearanceBase Appearance { get { return appearance ?? (appearance = new Appearance()); } set { appearance = value; Grid?.InvalidateRow(this); } }
+        /// <summary>The row's place in the grid (client coordinates), or null when it is not shown.</summary>
+        public RowUIElement GetUIElement(RowScrollRegion rowScrollRegion, ColScrollRegion colScrollRegion)
+        {
+            var g = Grid as UltraGrid;
+            int i = g == null ? -1 : g.ViewIndexOf(this);
+            if (i < 0) return null;
+            var r = g.View.GetRowDisplayRectangle(i, false);
+            r.Offset(g.View.Location);
+            return new RowUIElement { Rect = r };
+        }
         public bool HasAppearance { get { return appearance != null; } }
         public AppearanceBase CellAppearance { get; set; } = new Appearance();
         public bool DataChanged { get; internal set; }
@@ -289,8 +305,12 @@ namespace Infragistics.Win.UltraWinGrid
         public void Reset() { position = -1; }
     }
 
+    public class RowUIElement : UIElement { }
+
     public class FilterCondition
     {
+        /// <summary>A condition holds no resources; it only leaves its column.</summary>
+        public void Dispose() { Column = null; }
         public FilterCondition() { }
         public FilterCondition(FilterComparisionOperator comparisionOperator, object compareValue) { ComparisionOperator = comparisionOperator; CompareValue = compareValue; }
         public FilterCondition(UltraGridColumn column, FilterComparisionOperator comparisionOperator, object compareValue) : this(comparisionOperator, compareValue) { Column = column; }
@@ -425,6 +445,13 @@ namespace Infragistics.Win.UltraWinGrid
         public int IndexOf(UltraGridRow row) { return rows.IndexOf(row); }
         public int IndexOf(object listObject) { return rows.FindIndex(r => Equals(r.ListObject, listObject)); }
         public bool Contains(UltraGridRow row) { return rows.Contains(row); }
+        /// <summary>Moves the row to another place in the grid's display; the data source keeps its order.</summary>
+        public void Move(UltraGridRow row, int index, bool fireEvents)
+        {
+            if (!rows.Remove(row)) return;
+            rows.Insert(Math.Max(0, Math.Min(rows.Count, index)), row);
+            Grid?.OnRowsChanged();
+        }
         public UltraGridRow[] All { get { return rows.ToArray(); } }
         public RowEnumerator GetEnumerator() { return new RowEnumerator(rows); }
         IEnumerator IEnumerable.GetEnumerator() { return GetEnumerator(); }

@@ -14,24 +14,24 @@ Namespace My.Resources
                 Return resourceMan
             End Get
         End Property
-        Friend ReadOnly Property FRADemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property FRADemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("FRADemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("FRADemo080"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property FREDemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property FREDemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("FREDemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("FREDemo080"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property FRVDemo210() As System.Drawing.Bitmap
+        Friend ReadOnly Property FRVDemo210() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("FRVDemo210"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("FRVDemo210"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property FSUSDemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property FSUSDemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("FSUSDemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("FSUSDemo080"), Byte())
             End Get
         End Property
         Friend ReadOnly Property LorberiaApp() As System.Drawing.Icon
@@ -44,14 +44,14 @@ Namespace My.Resources
                 Return CType(ResourceManager.GetObject("RENVEREL_logo_med"), System.Drawing.Bitmap)
             End Get
         End Property
-        Friend ReadOnly Property TIBDemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property TIBDemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("TIBDemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("TIBDemo080"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property TSDDemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property TSDDemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("TSDDemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("TSDDemo080"), Byte())
             End Get
         End Property
         Friend ReadOnly Property bdpappnew() As System.Drawing.Icon
