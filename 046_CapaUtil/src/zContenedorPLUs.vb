@@ -789,7 +789,7 @@ Partial Public Class zContenedorPLUs
 
         ' Anything other than a PLU button is drawn as a blank: interior background, black
         ' border and no text.
-        If st.TipoElemento = ModTiposTpv.ElementosMaxipantalla.BotonPLU Then
+        If st.TipoElemento = ModTiposTpv.ElementosMaxipantalla.PLU Then
             p.ColorDegradado = mPluColorDegradado
             p.ColorSubtitulo = mPluColorSubtitulo
         Else
@@ -810,6 +810,69 @@ Partial Public Class zContenedorPLUs
     Private Sub PonerPagina()
         'Llama al otro con el valor actual y en el caso que no se haya modificado el actual no hace nada
         PonerPagina(mPagina)
+    End Sub
+    ''' <summary>
+    ''' Shows page Pagina: every element of the array is a child at its own index (so the child
+    ''' index is the index in the array); those of this page are placed in its cells and shown,
+    ''' the rest hidden. The first page keeps its last cell for the next-page key, later pages
+    ''' their last two for previous and next (as CalcularMaxPag counts them). Nothing is done
+    ''' when the page is the one shown and no redraw is pending.
+    ''' </summary>
+    Private Sub PonerPagina(ByVal Pagina As Integer)
+        If mRecalcularApariencia Then
+            CalcularAparienciaControl()
+            mRecalcularApariencia = False
+        End If
+        CalcularMaxPag()
+        Pagina = Math.Max(0, Math.Min(Pagina, NPaginas - 1))
+        If Pagina = mPaginaOld AndAlso Not mDibujarPagina Then Exit Sub
+        If Nhor <= 0 OrElse Nver <= 0 Then Exit Sub
+
+        SuspendLayout()
+        EliminarPLUs()
+        Dim ElemPorPag As Integer = Nhor * Nver
+        Dim Primero As Integer = 0
+        Dim Huecos As Integer = ElemPorPag
+        If NPaginas > 1 Then
+            If Pagina = 0 Then
+                Huecos = ElemPorPag - 1
+            Else
+                Primero = (ElemPorPag - 1) + (ElemPorPag - 2) * (Pagina - 1)
+                Huecos = ElemPorPag - 2
+            End If
+        End If
+        For i As Integer = 0 To mPLUs.GetLength(0) - 1
+            Dim hueco As Integer = i - Primero
+            Dim enPagina As Boolean = hueco >= 0 AndAlso hueco < Huecos
+            If Not enPagina Then hueco = 0
+            CrearElementoPagina(mPLUs(i), i, hueco \ Nhor, hueco Mod Nhor)
+            Controls(Controls.Count - 1).Visible = enPagina
+        Next
+        If NPaginas > 1 Then
+            If Pagina > 0 Then CrearTeclaPagina(ModTiposTpv.FuncionesTpv.AnteriorHor, "<<", ElemPorPag - 2)
+            If Pagina < NPaginas - 1 Then CrearTeclaPagina(ModTiposTpv.FuncionesTpv.SiguienteHor, ">>", ElemPorPag - 1)
+        End If
+        mPagina = Pagina
+        mPaginaOld = Pagina
+        mDibujarPagina = False
+        ResumeLayout()
+        Invalidate()
+    End Sub
+
+    Private Sub CrearTeclaPagina(ByVal Funcion As ModTiposTpv.FuncionesTpv, ByVal Texto As String, ByVal Hueco As Integer)
+        Dim Tecla As New zLaTecla
+        Tecla.Left = PosicionPLUs(Hueco \ Nhor, Hueco Mod Nhor).Left
+        Tecla.Top = PosicionPLUs(Hueco \ Nhor, Hueco Mod Nhor).Top
+        Tecla.Width = zPLU.AnchoDelControl(mImgPluWidth)
+        Tecla.Height = zPLU.AltoDelControl(mImgPluHeight, mPlusConSubtitulo)
+        Tecla.Funcion = Funcion
+        Tecla.Text = Texto
+        Controls.Add(Tecla)
+        AddHandler Tecla.MouseDown, AddressOf PluMouseDown
+    End Sub
+
+    Private Sub CrearElementoPagina(ByVal st As ModTiposTpv.EstructuraPLU, ByVal Indice As Integer, ByVal fil As Integer, ByVal col As Integer)
+        CrearPLUXIndiceEstructura(st, Indice, fil, col)
     End Sub
 #End Region
 #Region " operaciones de Publicas    de la clase "
@@ -848,7 +911,7 @@ Partial Public Class zContenedorPLUs
         Dim tecla As zLaTecla
 
 
-        If Estructura.TipoElemento = ModTiposTpv.ElementosMaxipantalla.BotonPLU Then
+        If Estructura.TipoElemento = ModTiposTpv.ElementosMaxipantalla.PLU Then
             'Se actualiza solo el contenido del PLU NO se inicializa lo demas para que no se recargue la plantilla si se esta duplicando
 
             PLU.SuspendLayout()

@@ -814,6 +814,76 @@ Partial Public Class zContenedorPLUsBalanza
     Private Sub PonerPagina()
         PonerPagina(Me.mPagina)
     End Sub
+    ''' <summary>
+    ''' Shows page Pagina: every element of the array is a child at its own index (so the child
+    ''' index is the index in the array); those of this page are placed in its cells and shown,
+    ''' the rest hidden. The first page keeps its last cell for the next-page key, later pages
+    ''' their last two for previous and next (as CalcularMaxPag counts them). Nothing is done
+    ''' when the page is the one shown and no redraw is pending.
+    ''' </summary>
+    Private Sub PonerPagina(ByVal Pagina As Integer)
+        If mRecalcularApariencia Then
+            CalcularAparienciaControl()
+            mRecalcularApariencia = False
+        End If
+        CalcularMaxPag()
+        Pagina = Math.Max(0, Math.Min(Pagina, NPaginas - 1))
+        If Pagina = mPaginaOld AndAlso Not mDibujarPagina Then Exit Sub
+        If Nhor <= 0 OrElse Nver <= 0 Then Exit Sub
+
+        SuspendLayout()
+        EliminarPLUs()
+        Dim ElemPorPag As Integer = Nhor * Nver
+        Dim Primero As Integer = 0
+        Dim Huecos As Integer = ElemPorPag
+        If NPaginas > 1 Then
+            If Pagina = 0 Then
+                Huecos = ElemPorPag - 1
+            Else
+                Primero = (ElemPorPag - 1) + (ElemPorPag - 2) * (Pagina - 1)
+                Huecos = ElemPorPag - 2
+            End If
+        End If
+        For i As Integer = 0 To mPLUs.GetLength(0) - 1
+            Dim hueco As Integer = i - Primero
+            Dim enPagina As Boolean = hueco >= 0 AndAlso hueco < Huecos
+            If Not enPagina Then hueco = 0
+            CrearElementoPagina(mPLUs(i), i, hueco \ Nhor, hueco Mod Nhor)
+            Controls(Controls.Count - 1).Visible = enPagina
+        Next
+        If NPaginas > 1 Then
+            If Pagina > 0 Then CrearTeclaPagina(ModTiposTpv.FuncionesTpv.AnteriorHor, "<<", ElemPorPag - 2)
+            If Pagina < NPaginas - 1 Then CrearTeclaPagina(ModTiposTpv.FuncionesTpv.SiguienteHor, ">>", ElemPorPag - 1)
+        End If
+        mPagina = Pagina
+        mPaginaOld = Pagina
+        mDibujarPagina = False
+        ResumeLayout()
+        Invalidate()
+    End Sub
+
+    Private Sub CrearTeclaPagina(ByVal Funcion As ModTiposTpv.FuncionesTpv, ByVal Texto As String, ByVal Hueco As Integer)
+        Dim Tecla As New zLaTecla
+        Tecla.Left = PosicionPLUs(Hueco \ Nhor, Hueco Mod Nhor).Left
+        Tecla.Top = PosicionPLUs(Hueco \ Nhor, Hueco Mod Nhor).Top
+        Tecla.Width = zPLUBalanza.AnchoDelControl(mImgPluWidth)
+        Tecla.Height = zPLUBalanza.AltoDelControl(mImgPluHeight, mPlusConSubtitulo)
+        Tecla.Funcion = Funcion
+        Tecla.Text = Texto
+        Controls.Add(Tecla)
+        AddHandler Tecla.MouseDown, AddressOf PluMouseDown
+    End Sub
+
+    Private Sub CrearElementoPagina(ByVal st As ModTiposTpv.EstructuraPLU, ByVal Indice As Integer, ByVal fil As Integer, ByVal col As Integer)
+        Dim p As New zPLUBalanza(st)
+        p.TipoVisualizacion = mTipoVisualizacion
+        p.Left = PosicionPLUs(fil, col).Left
+        p.Top = PosicionPLUs(fil, col).Top
+        p.IndiceEnContenedor = Indice
+        Controls.Add(p)
+        AddHandler p.MouseDown, AddressOf PluMouseDown
+        AddHandler p.MouseUp, AddressOf PluMouseUp
+    End Sub
 
     ''' <summary>
     ''' Añade un PLU al final del array de PLUs (PLUs) que tiene el contenedor.
@@ -858,7 +928,7 @@ Partial Public Class zContenedorPLUsBalanza
     Public Sub ActualizarPLU(ByVal PLU As zPLUBalanza, ByVal Estructura As ModTiposTpv.EstructuraPLU)
         ' Only the three TipoElemento values handled below change anything. Any other type leaves
         ' the element untouched.
-        If Estructura.TipoElemento = ModTiposTpv.ElementosMaxipantalla.PLUBalanza Then
+        If Estructura.TipoElemento = ModTiposTpv.ElementosMaxipantalla.PLU Then
             PLU.SuspendLayout()
 
             'Si el control PLU no tiene asignada la Estructura (es decir, ha sido modificado o es nuevo) hay que asignar el ancho
@@ -956,7 +1026,7 @@ Partial Public Class zContenedorPLUsBalanza
             PLU.Codigo = ""
             PLU.ResumeLayout()
             'Realizar la estructura
-            Dim Aux As New EstructuraPLU
+            Dim Aux As New ModTiposTpv.EstructuraPLU
             Aux.TipoElemento = ModTiposTpv.ElementosMaxipantalla.PLUVacio
             Aux.Foto = ""
             Aux.TextoLinea1 = ""
@@ -981,7 +1051,7 @@ Partial Public Class zContenedorPLUsBalanza
     ''' el DragDrop del contenedor.
     ''' </remarks>
     Public Sub BorrarTecla(ByVal tecla As zLaTecla)
-        Dim Estructura As New EstructuraPLU
+        Dim Estructura As New ModTiposTpv.EstructuraPLU
         Estructura.AltoImagen = Me.mImgPluHeight
         Estructura.AnchoImagen = Me.mImgPluWidth
         Estructura.TipoElemento = ModTiposTpv.ElementosMaxipantalla.PLUVacio
@@ -1043,7 +1113,7 @@ Partial Public Class zContenedorPLUsBalanza
     ''' </summary>
     ''' <param name="Codigo">Código del PLU(zPLUBalanza) al que se quiere acceder.</param>
     Public Sub PulsarPLU(ByVal Codigo As String)
-        Dim Aux As EstructuraPLU
+        Dim Aux As ModTiposTpv.EstructuraPLU
         For Each Aux In Me.mPLUs
             If Aux.Codigo = Codigo Then
                 ' The event gets a new zPLUBalanza built from the structure, not the child control
