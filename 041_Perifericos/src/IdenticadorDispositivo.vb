@@ -4,6 +4,7 @@ Public Class IdenticadorDispositivo
         TpvNet = 0
         Galvonia = 1
         Android = 4 'Acordado así
+        BALANZAANDROID_CS1200 = 5 ' the Android scale 046 prints to
     End Enum
 
     ReadOnly Property Tipo As TipoDispositivo

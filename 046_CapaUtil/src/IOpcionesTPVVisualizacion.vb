@@ -7,6 +7,9 @@ Public Interface IOpcionesTPVVisualizacion
     Property ColorFondo() As Color
     Property ColorRedonda() As Color
     Property ColorLetra() As Color
+    Property ColorCirculoSeleccionado() As Color
+    Property ColorPrecio() As Color
+    Property ColorFondoPrecio() As Color
     Property MantenerSeleccion() As Boolean
     Property Seleccionado() As Boolean
     Property drDatos() As DataRow

@@ -209,6 +209,7 @@ Public Class ModTiposTpv
         TransferenciaPagoMasivo
         LeerFidelizacionZuplyit
         BubbleCerdanya
+        Garnotra
     End Enum
     ''' <summary>
     ''' Terminal functions use 1000 to 2001. Below 1000 the codes are keys: control keys, characters
@@ -347,6 +348,9 @@ Public Class ModTiposTpv
         ''' function would take 1125.
         ''' </summary>
         TpvPresupuestos = 1124
+        ' Functions zBotoneraTPV draws as graphics.
+        BtnRedondeo1Cent = 1125
+        BtnRedondeo5Cent = 1126
         ''' <summary>
         ''' Values from 1999 upward are set apart from the consecutive function block.
         ''' </summary>
@@ -356,6 +360,8 @@ Public Class ModTiposTpv
         'NO Permitidos a PLU 
         BS = 8
         Shift = 12
+        Ctrl = 17
+        Alt = 18
         Enter = 13
         'Otras asignaciones
         Tecla00 = 31

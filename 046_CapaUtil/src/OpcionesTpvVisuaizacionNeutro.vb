@@ -14,13 +14,13 @@ Public Class OpcionesTpvVisuaizacionNeutro
 
     Public Property ColorRedonda As Color Implements IOpcionesTPVVisualizacion.ColorRedonda
 
-    Public Property ColorCirculoSeleccionado As Color
+    Public Property ColorCirculoSeleccionado As Color Implements IOpcionesTPVVisualizacion.ColorCirculoSeleccionado
 
     Public Property ColorLetra As Color Implements IOpcionesTPVVisualizacion.ColorLetra
 
-    Public Property ColorPrecio As Color
+    Public Property ColorPrecio As Color Implements IOpcionesTPVVisualizacion.ColorPrecio
 
-    Public Property ColorFondoPrecio As Color
+    Public Property ColorFondoPrecio As Color Implements IOpcionesTPVVisualizacion.ColorFondoPrecio
 
     Public Property MantenerSeleccion As Boolean Implements IOpcionesTPVVisualizacion.MantenerSeleccion
 
@@ -41,8 +41,6 @@ Public Class OpcionesTpvVisuaizacionNeutro
         Me._Precio = iOpc.Precio
         Me._ColorFondo = iOpc.ColorFondo
         Me._ColorRedonda = iOpc.ColorRedonda
-        ' Not in the interface, so this is read by late binding: the source must expose a member
-        ' of this name or the call fails at run time.
         Me._ColorCirculoSeleccionado = CObj(iOpc).ColorCirculoSeleccionado
         Me._ColorLetra = iOpc.ColorLetra
         Me._ColorPrecio = CObj(iOpc).ColorPrecio

@@ -123,7 +123,7 @@ Public Class OpcionesVendingVer34
     ''' <summary>Color del precio</summary>
     <System.ComponentModel.Category("Mireto")>
     <System.ComponentModel.Description("PrecioFont")>
-    Public Property ColorPrecio As System.Drawing.Color
+    Public Property ColorPrecio As System.Drawing.Color Implements IOpcionesTPVVisualizacion.ColorPrecio
         Get
             Return mIOpcion.ColorPrecio
         End Get
@@ -161,7 +161,7 @@ Public Class OpcionesVendingVer34
     ''' <summary>ColorFondoPrecio</summary>
     <System.ComponentModel.Category("Mireto")>
     <System.ComponentModel.Description("PrecioFont")>
-    Public Property ColorFondoPrecio As System.Drawing.Color
+    Public Property ColorFondoPrecio As System.Drawing.Color Implements IOpcionesTPVVisualizacion.ColorFondoPrecio
         Get
             Return mIOpcion.ColorFondoPrecio
         End Get
@@ -377,7 +377,7 @@ Public Class OpcionesVendingVer34
     ''' <summary>Color de la redonda seleccionada</summary>
     <System.ComponentModel.Category("Mireto")>
     <System.ComponentModel.Description("Color de la redonda seleccionada")>
-    Public Property ColorCirculoSeleccionado As Color
+    Public Property ColorCirculoSeleccionado As Color Implements IOpcionesTPVVisualizacion.ColorCirculoSeleccionado
         Get
             Return mIOpcion.ColorCirculoSeleccionado
         End Get

@@ -31,7 +31,7 @@ Public Class PostImpresionAndroidBitmapSender
 
     Public Overrides Function StreamSend(st As MemoryStream, DescripcionEnvio As String) As String
 
-        Dim printer As IImpresora
+        Dim printer As HAL_PrnMatrix_AndroidImpl
         printer = HAL_SelectorPrnMatrix.dameGestorPrinter.GetImpresora("", mHostAddress)
         ' Always returns an empty string; the driver's result is not reported.
         printer.NotificarImpresionPorDriver(st)

@@ -116,7 +116,7 @@ Public Class PostImpresionAndroidEscPOSBitmapSender
     End Function
 
     Public Overrides Function StreamSend(st As MemoryStream, descripcionEnvio As String) As String
-        Dim printer As IImpresora
+        Dim printer As HAL_PrnMatrix_AndroidImpl
         printer = HAL_SelectorPrnMatrix.dameGestorPrinter.GetImpresora("", mHostAddress)
         printer.NotificarImpresionPorDriver(st)
 

@@ -45,13 +45,13 @@ Public Class PostImpresionHoneiBitmapSender
     Public Overrides Function StreamSend(st As MemoryStream, DescripcionEnvio As String) As String
         Dim retorno As String
 
-        Dim printer As IImpresora
+        Dim printer As HAL_PrnMatrix_AndroidImpl
         printer = HAL_SelectorPrnMatrix.dameGestorPrinter.GetImpresora("", IpDispositivo)
 
-        Dim printInfo = printer.GetPrinterInfo(PrinterObserverInfo.DestinoImpresion.HTTPJSONSOCKET)
+        Dim printInfo = printer.GetPrinterInfo(PrinterObserverInfo.DestinoImpresion.ApiImpresionHonei)
         ' Failures are returned as message text. An empty string means the printer answered
         ' 200.
-        If printInfo.DestinoTipo <> PrinterObserverInfo.DestinoImpresion.HTTPJSONSOCKET Then Return "Destino incorrecto"
+        If printInfo.DestinoTipo <> PrinterObserverInfo.DestinoImpresion.ApiImpresionHonei Then Return "Destino incorrecto"
 
         Dim req As HttpWebRequest
         Dim httpResponse As HttpWebResponse
@@ -61,10 +61,10 @@ Public Class PostImpresionHoneiBitmapSender
         Dim urlHoneiSoftwareHouse As Uri
         Try
             ' An empty target or one UriBuilder rejects ends here without sending anything.
-            If printInfo.DataKV(PrinterObserverInfo.InfoPrintKeys.HTTPJSONOBJTARGETIP).Length = 0 Then
+            If printInfo.DataKV(PrinterObserverInfo.InfoPrintKeys.PrintURL).Length = 0 Then
                 Return "Impresora no encontrada incorrecto"
             End If
-            urlHoneiSoftwareHouse = New UriBuilder(printInfo.DataKV(PrinterObserverInfo.InfoPrintKeys.HTTPJSONOBJTARGETIP)).Uri
+            urlHoneiSoftwareHouse = New UriBuilder(printInfo.DataKV(PrinterObserverInfo.InfoPrintKeys.PrintURL)).Uri
         Catch ex As Exception
             Return "Formato de destino impresora incorrecto"
 
@@ -76,7 +76,7 @@ Public Class PostImpresionHoneiBitmapSender
         ' The venue key comes from the printer configuration. SOFTWARE_HOUSE_ID goes as the
         ' bearer token.
         Dim headers As WebHeaderCollection = New WebHeaderCollection() From {
-            {"venue-api-key", printInfo.DataKV(PrinterObserverInfo.InfoPrintKeys.HTTPJSONAPIKEY)},
+            {"venue-api-key", printInfo.DataKV(PrinterObserverInfo.InfoPrintKeys.ApiKey)},
             {"Authorization", "Bearer " & SOFTWARE_HOUSE_ID}
         }
 

@@ -1708,7 +1708,7 @@ Public Class zBotoneraTPV
             BotoneraRow = CType(row, DsBotonera.BotoneraRow)
 
             'Actualizamos el valor del paralelo del estado
-            If BotoneraRow.Funcion = ModTiposTpv.FuncionesTpv.TeclaProgramada Then
+            If BotoneraRow.Funcion = ModTiposTpv.FuncionesTpv.TpvTeclaProgramada Then
                 ' Every row is rewritten, so keys not in the lists are enabled again, and neither
                 ' list may be Nothing. Programmed keys are matched by CodTeclaProgramada, all
                 ' other keys by function.
@@ -1831,7 +1831,7 @@ Public Class zBotoneraTPV
                 Return "MOSTRARTOTAL"
             Case ModTiposTpv.UtilidadesEspecialesTpv.CambiarPerfil
                 Return "CAMBIARPERFIL"
-            Case ModTiposTpv.UtilidadesEspecialesTpv.BubbleAlnelin
+            Case ModTiposTpv.UtilidadesEspecialesTpv.BubbleCerdanya
                 Return "BUBBLE"
             Case Else
                 Return ""
@@ -1912,7 +1912,7 @@ Public Class zBotoneraTPV
                 Return True
 
             Case "BUBBLE"
-                FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.BubbleAlnelin
+                FuncionEspecial = ModTiposTpv.UtilidadesEspecialesTpv.BubbleCerdanya
                 Return True
 
             Case Else

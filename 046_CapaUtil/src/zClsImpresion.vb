@@ -287,7 +287,7 @@ Public Class zClsImpresion
                     If PrnMatricial IsNot Nothing Then
                         nuevoImpresor = New ClsImpresorDriverPosForNet(PrnMatricial, taPapelMM, False)
                     ElseIf mParamImpresora.NombreImpresora.StartsWith("Android Paytef") Then
-                        If mDispositivoOrigen.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.SMARTPHONE Then
+                        If mDispositivoOrigen.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
                             ' ScaleFactor maps the paper width to 400 units; a paper 320 px wide
                             ' gives 1.25.
                             Dim ScaleFactor As Single = CSng(400 / taPapelMM.Width)
@@ -297,7 +297,7 @@ Public Class zClsImpresion
                             nuevoImpresor = New ClsImpresorDriver(mParamImpresora.NombreImpresora, taPapelMM, False)
                         End If
                     ElseIf mParamImpresora.NombreImpresora.StartsWith("Android Ecopaynet") Then
-                        If mDispositivoOrigen.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.SMARTPHONE Then
+                        If mDispositivoOrigen.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
                             Dim ScaleFactor As Single = CSng(400 / taPapelMM.Width)
                             Dim BmpSender As New PostImpresionEcopaynetImageSender(mDispositivoOrigen.IP)
                             nuevoImpresor = New ClsImpresorDriverBMP(taPapelMM, BmpSender, ScaleFactor)
@@ -305,7 +305,7 @@ Public Class zClsImpresion
                             nuevoImpresor = New ClsImpresorDriver(mParamImpresora.NombreImpresora, taPapelMM, False)
                         End If
                     ElseIf mParamImpresora.NombreImpresora.StartsWith("Android SUNMI v1") OrElse mParamImpresora.NombreImpresora.StartsWith("Android ITOS CM35") OrElse mParamImpresora.NombreImpresora.StartsWith("Android DojoPocket Duo") Then
-                        If mDispositivoOrigen.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.SMARTPHONE Then
+                        If mDispositivoOrigen.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
                             ' Here the target is 384 units; a 320 px paper gives 1.2.
                             Dim ScaleFactor As Single = CSng(384 / taPapelMM.Width)
                             Dim imageSender As New PostImpresionAndroidBitmapSender(mDispositivoOrigen.IP)
@@ -314,7 +314,7 @@ Public Class zClsImpresion
                             nuevoImpresor = New ClsImpresorDriver(mParamImpresora.NombreImpresora, taPapelMM, False)
                         End If
                     ElseIf mParamImpresora.NombreImpresora.StartsWith("Android Honei") Then
-                        If mDispositivoOrigen.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.SMARTPHONE Then
+                        If mDispositivoOrigen.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
                             Dim ScaleFactor As Single = CSng(384 / taPapelMM.Width)
                             Dim imageSender As New PostImpresionHoneiBitmapSender(mDispositivoOrigen.IP)
                             nuevoImpresor = New ClsImpresorDriverBMP(taPapelMM, imageSender, ScaleFactor)
@@ -3209,7 +3209,7 @@ Public Class zClsImpresion
         End Function
 
         Public Shared Function ObtenerNombreDocumentoEnvio(ByVal TipoDocumento As zModImpresionDeclaracions.enumMascaraNombreDisenyo, ByVal Serie As String, ByVal Numero As String) As String
-            Dim nombreFichero As New Text.StringBuilder
+            Dim nombreFichero As New System.Text.StringBuilder
             Select Case TipoDocumento
                 Case zModImpresionDeclaracions.enumMascaraNombreDisenyo.ALVDRV : nombreFichero.Append("AlbVen_")
                 Case zModImpresionDeclaracions.enumMascaraNombreDisenyo.PREDRV : nombreFichero.Append("PreVen_")
