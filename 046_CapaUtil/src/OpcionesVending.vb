@@ -90,7 +90,7 @@ Partial Public Class OpcionesVending
     End Property
 
     <Category("Mireto"), Description("PrecioFont")>
-    Public Property ColorPrecio() As Color
+    Public Property ColorPrecio() As Color Implements IOpcionesTPVVisualizacion.ColorPrecio
         Get
             ' ColorPrecio is read by late binding, not through the interface, so any object passed
             ' to EstablecerPropiedades must expose ColorPrecio, ColorFondoPrecio and
@@ -105,7 +105,7 @@ Partial Public Class OpcionesVending
     End Property
 
     <Category("Mireto"), Description("PrecioFont")>
-    Public Property ColorFondoPrecio() As Color
+    Public Property ColorFondoPrecio() As Color Implements IOpcionesTPVVisualizacion.ColorFondoPrecio
         Get
             Return CObj(mIOpcion).ColorFondoPrecio
         End Get
@@ -211,7 +211,7 @@ Partial Public Class OpcionesVending
     End Property
 
     <Category("Mireto"), Description("Color de la redonda seleccionada")>
-    Public Property ColorCirculoSeleccionado() As Color
+    Public Property ColorCirculoSeleccionado() As Color Implements IOpcionesTPVVisualizacion.ColorCirculoSeleccionado
         Get
             Return CObj(mIOpcion).ColorCirculoSeleccionado
         End Get

@@ -347,7 +347,7 @@ Public Module zModTiposTPV
         UltimoAlbaran
         UltimaFacturaRectificativa
         UltimaFacturaAlbaran
-        Error
+        [Error]
     End Enum
     <ComponentModel.DefaultValue(0)> Public Enum UtilidadesEspecialesTecla As Short
         Ninguna
