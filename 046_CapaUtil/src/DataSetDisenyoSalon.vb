@@ -51,6 +51,16 @@ Partial Public Class DataSetDisenyoSalon
             Me.Columns.Add("Salon_Id", GetType(Integer))
             Me.Columns("Salon_Id").AutoIncrement = True
             Me.Columns.Add("zNumeroSalon", GetType(Decimal))
+            Me.Columns.Add("zTipoFondo", GetType(Integer))
+            Me.Columns.Add("zDetalleTextura", GetType(Double))
+            Me.Columns.Add("zColorFondo", GetType(Integer))
+            Me.Columns.Add("zRecursoTextura", GetType(Integer))
+            Me.Columns.Add("zRutaImagen", GetType(String))
+            Me.Columns.Add("zColorComprobante", GetType(Integer))
+            Me.Columns.Add("zColorFacturada", GetType(Integer))
+            Me.Columns.Add("zColorOcupada", GetType(Integer))
+            Me.Columns.Add("zMostrarComensalesSentados", GetType(Boolean))
+            Me.Columns.Add("zMostrarTiempoOcupacionMesa", GetType(Boolean))
             Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.Columns("Salon_Id")}
         End Sub
 
@@ -110,6 +120,136 @@ Partial Public Class DataSetDisenyoSalon
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
         End Sub
+
+        Public Property zTipoFondo() As Integer
+            Get
+                Return CType(Me("zTipoFondo"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("zTipoFondo") = value
+            End Set
+        End Property
+
+        Public Function IszTipoFondoNull() As Boolean
+            Return Me.IsNull("zTipoFondo")
+        End Function
+
+        Public Property zDetalleTextura() As Double
+            Get
+                Return CType(Me("zDetalleTextura"), Double)
+            End Get
+            Set(ByVal value As Double)
+                Me("zDetalleTextura") = value
+            End Set
+        End Property
+
+        Public Function IszDetalleTexturaNull() As Boolean
+            Return Me.IsNull("zDetalleTextura")
+        End Function
+
+        Public Property zColorFondo() As Integer
+            Get
+                Return CType(Me("zColorFondo"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("zColorFondo") = value
+            End Set
+        End Property
+
+        Public Function IszColorFondoNull() As Boolean
+            Return Me.IsNull("zColorFondo")
+        End Function
+
+        Public Property zRecursoTextura() As Integer
+            Get
+                Return CType(Me("zRecursoTextura"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("zRecursoTextura") = value
+            End Set
+        End Property
+
+        Public Function IszRecursoTexturaNull() As Boolean
+            Return Me.IsNull("zRecursoTextura")
+        End Function
+
+        Public Property zRutaImagen() As String
+            Get
+                Return CType(Me("zRutaImagen"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("zRutaImagen") = value
+            End Set
+        End Property
+
+        Public Function IszRutaImagenNull() As Boolean
+            Return Me.IsNull("zRutaImagen")
+        End Function
+
+        Public Property zColorComprobante() As Integer
+            Get
+                Return CType(Me("zColorComprobante"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("zColorComprobante") = value
+            End Set
+        End Property
+
+        Public Function IszColorComprobanteNull() As Boolean
+            Return Me.IsNull("zColorComprobante")
+        End Function
+
+        Public Property zColorFacturada() As Integer
+            Get
+                Return CType(Me("zColorFacturada"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("zColorFacturada") = value
+            End Set
+        End Property
+
+        Public Function IszColorFacturadaNull() As Boolean
+            Return Me.IsNull("zColorFacturada")
+        End Function
+
+        Public Property zColorOcupada() As Integer
+            Get
+                Return CType(Me("zColorOcupada"), Integer)
+            End Get
+            Set(ByVal value As Integer)
+                Me("zColorOcupada") = value
+            End Set
+        End Property
+
+        Public Function IszColorOcupadaNull() As Boolean
+            Return Me.IsNull("zColorOcupada")
+        End Function
+
+        Public Property zMostrarComensalesSentados() As Boolean
+            Get
+                Return CType(Me("zMostrarComensalesSentados"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("zMostrarComensalesSentados") = value
+            End Set
+        End Property
+
+        Public Function IszMostrarComensalesSentadosNull() As Boolean
+            Return Me.IsNull("zMostrarComensalesSentados")
+        End Function
+
+        Public Property zMostrarTiempoOcupacionMesa() As Boolean
+            Get
+                Return CType(Me("zMostrarTiempoOcupacionMesa"), Boolean)
+            End Get
+            Set(ByVal value As Boolean)
+                Me("zMostrarTiempoOcupacionMesa") = value
+            End Set
+        End Property
+
+        Public Function IszMostrarTiempoOcupacionMesaNull() As Boolean
+            Return Me.IsNull("zMostrarTiempoOcupacionMesa")
+        End Function
 
         Public Property Salon_Id() As Integer
             Get

@@ -147,6 +147,14 @@ Partial Public Class DsBotonera
             Return CType(Me.NewRow, BotoneraRow)
         End Function
 
+        ''' <summary>The key at page, column and row, or Nothing.</summary>
+        Public Function FindByPaginaColumnaFila(ByVal Pagina As Integer, ByVal Columna As Integer, ByVal Fila As Integer) As BotoneraRow
+            For Each r As BotoneraRow In Me.Select(String.Format("Pagina = {0} AND Columna = {1} AND Fila = {2}", Pagina, Columna, Fila))
+                Return r
+            Next
+            Return Nothing
+        End Function
+
         Public Sub RemoveBotoneraRow(ByVal row As BotoneraRow)
             Me.Rows.Remove(row)
         End Sub

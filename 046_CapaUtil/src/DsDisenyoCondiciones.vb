@@ -85,6 +85,10 @@ Partial Public Class DsDisenyoCondiciones
             Return CType(Me.NewRow, CodDescRow)
         End Function
 
+        Public Function FindByCodigo(ByVal Codigo As Integer) As CodDescRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}), CodDescRow)
+        End Function
+
         Public Sub RemoveCodDescRow(ByVal row As CodDescRow)
             Me.Rows.Remove(row)
         End Sub

@@ -40,6 +40,7 @@ Partial Public Class DsMonitorDeEntrega
             Me.TableName = "Estado"
             Me.Columns.Add("id", GetType(Integer))
             Me.Columns.Add("Descripcion", GetType(String))
+            Me.Columns.Add("Visible", GetType(Boolean))
             Me.PrimaryKey = New Global.System.Data.DataColumn() {Me.Columns("id")}
         End Sub
 
@@ -65,10 +66,11 @@ Partial Public Class DsMonitorDeEntrega
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddEstadoRow(ByVal id As Integer, ByVal Descripcion As String) As EstadoRow
+        Public Overloads Function AddEstadoRow(ByVal id As Integer, ByVal Descripcion As String, ByVal Visible As Boolean) As EstadoRow
             Dim row As EstadoRow = CType(Me.NewRow, EstadoRow)
             row("id") = id
             row("Descripcion") = Descripcion
+            row("Visible") = Visible
             Me.Rows.Add(row)
             Return row
         End Function

@@ -32,9 +32,9 @@ Public Class FormGestorMonitorEntrega
             ' Id 0 is the fallback row for any state returned by the service that has no entry
             ' here.
             .AddEstadoRow(0, "NoDefinido", True)
-            .AddEstadoRow(LantaZa.WebLink_Enums.EnumEstadoEntrega.EnPreparacion, "En Preparación", True)
-            .AddEstadoRow(LantaZa.WebLink_Enums.EnumEstadoEntrega.Preparado, "Preparado", True)
-            .AddEstadoRow(LantaZa.WebLink_Enums.EnumEstadoEntrega.Entregado, "Entregado", True)
+            .AddEstadoRow(LantaZa.WebLink_Enums.EnumEstadoEntrega.PreparacionIniciada, "En Preparación", True)
+            .AddEstadoRow(LantaZa.WebLink_Enums.EnumEstadoEntrega.PreparacionFinalizada, "Preparado", True)
+            .AddEstadoRow(LantaZa.WebLink_Enums.EnumEstadoEntrega.Finalizada, "Entregado", True)
         End With
 
         '-- Configurar grid
@@ -201,7 +201,7 @@ Public Class FormGestorMonitorEntrega
             AnyadirAvisoConTimer("Anyadiendo nueva entrega")
             Using _objClienteRestCocina = New ClienteRESTMonitorDeEntrega(HostAddress, mLogComunicacion, "Monitor Entregas")
                 ' A new order always gets a fresh Guid and starts in EnPreparacion.
-                If _objClienteRestCocina.SetEstado(New LantaZa.EstadoEntrega_Comandos_InOut.wsInOutEstadoVisualEntrega(Guid.NewGuid(), mNumterminal, CInt(numComandaStr), LantaZa.WebLink_Enums.EnumEstadoEntrega.EnPreparacion)) Then
+                If _objClienteRestCocina.SetEstado(New LantaZa.EstadoEntrega_Comandos_InOut.wsInOutEstadoVisualEntrega(Guid.NewGuid(), mNumterminal, CInt(numComandaStr), LantaZa.WebLink_Enums.EnumEstadoEntrega.PreparacionIniciada)) Then
                     ObtenerEstados()
                     AnyadirAvisoConTimer("Nueva entrega anyadida")
                 Else
@@ -272,7 +272,7 @@ Public Class FormGestorMonitorEntrega
 
     Private Sub EnPreparacionBotonNaranja_Click(sender As Object, e As EventArgs) Handles EnPreparacionBotonNaranja.Click
 
-        SetEstado(LantaZa.WebLink_Enums.EnumEstadoEntrega.EnPreparacion)
+        SetEstado(LantaZa.WebLink_Enums.EnumEstadoEntrega.PreparacionIniciada)
 
     End Sub
 
@@ -308,13 +308,13 @@ Public Class FormGestorMonitorEntrega
 
     Private Sub PreparadoBotonNaranja_Click(sender As Object, e As EventArgs) Handles PreparadoBotonNaranja.Click
 
-        SetEstado(LantaZa.WebLink_Enums.EnumEstadoEntrega.Preparado)
+        SetEstado(LantaZa.WebLink_Enums.EnumEstadoEntrega.PreparacionFinalizada)
 
     End Sub
 
     Private Sub EntregadoBotonNaranja_Click(sender As Object, e As EventArgs) Handles EntregadoBotonNaranja.Click
 
-        SetEstado(LantaZa.WebLink_Enums.EnumEstadoEntrega.Entregado)
+        SetEstado(LantaZa.WebLink_Enums.EnumEstadoEntrega.Finalizada)
 
     End Sub
 
