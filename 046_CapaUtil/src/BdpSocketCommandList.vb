@@ -43,7 +43,7 @@ Public Class BdpSocketCommandList
     Protected Overridable Sub Dispose(disposing As Boolean)
         If Not Me.disposedValue Then
             SyncLock Commands
-                For Each Command In Commands
+                For Each Command As IBdpSocketCommand In Commands
                     Command.onDispose()
                 Next
                 Commands.Clear()

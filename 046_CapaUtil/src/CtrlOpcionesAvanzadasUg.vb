@@ -146,7 +146,7 @@ Public Class CtrlOpcionesAvanzadasUg
 
         ' With no rows, the user gets a message and the print dialog is never opened.
         If ug.Rows.Count < 1 Then
-            zInterCU.MessageBoxOk(Traduc(4208), zMsgBox.EstiloBasico.Medio, zMsgBox.IconosEnum.Ninguno, False)
+            zInterCU.MessageBoxOk(Traduc(4208), zMsgBox.EstiloBasico.Medio, 0, False)
             Return
         End If
 

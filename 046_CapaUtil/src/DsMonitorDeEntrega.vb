@@ -152,7 +152,7 @@ Partial Public Class DsMonitorDeEntrega
 
         Public Sub New()
             Me.TableName = "ComandaEstado"
-            Me.Columns.Add("id", GetType(Integer))
+            Me.Columns.Add("id", GetType(Guid))
             Me.Columns.Add("numComanda", GetType(String))
             Me.Columns.Add("estado", GetType(Integer))
             Me.Columns.Add("numTerminalCocina", GetType(Integer))
@@ -200,7 +200,7 @@ Partial Public Class DsMonitorDeEntrega
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddComandaEstadoRow(ByVal id As Integer, ByVal numComanda As String, ByVal parentEstadoRowByestado As EstadoRow, ByVal numTerminalCocina As Integer, ByVal numComandaCocina As Integer) As ComandaEstadoRow
+        Public Overloads Function AddComandaEstadoRow(ByVal id As Guid, ByVal numComanda As String, ByVal parentEstadoRowByestado As EstadoRow, ByVal numTerminalCocina As Integer, ByVal numComandaCocina As Integer) As ComandaEstadoRow
             Dim row As ComandaEstadoRow = CType(Me.NewRow, ComandaEstadoRow)
             row("id") = id
             row("numComanda") = numComanda
@@ -239,11 +239,11 @@ Partial Public Class DsMonitorDeEntrega
             MyBase.New(rb)
         End Sub
 
-        Public Property id() As Integer
+        Public Property id() As Guid
             Get
-                Return CType(Me("id"), Integer)
+                Return CType(Me("id"), Guid)
             End Get
-            Set(ByVal value As Integer)
+            Set(ByVal value As Guid)
                 Me("id") = value
             End Set
         End Property

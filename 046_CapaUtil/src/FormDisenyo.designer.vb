@@ -127,7 +127,7 @@ Partial Class FormDisenyo
 		Me.ToolStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
 		Me.ToolStrip1.Location = New System.Drawing.Point(0, 704)
 		Me.ToolStrip1.Name = "ToolStrip1"
-		Me.ToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.CabeceraMto
+		Me.ToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.CabeceraMto
 		Me.ToolStrip1.Size = New System.Drawing.Size(994, 22)
 		Me.ToolStrip1.TabIndex = 9
 		Me.ToolStrip1.Text = "ToolStrip1"

@@ -31,7 +31,7 @@ Public Class FormInsertarDecoracion
 
     Private Sub PanelLineaVertical_Paint(sender As Object, e As PaintEventArgs)
         Dim PenBlackWidth = New Pen(Color.Black, 4)
-        e.Graphics.DrawLine(PenBlackWidth, (Me.Width - PenBlackWidth.Width) / 2.0!, Me.Height * 0.1, (Me.Width - PenBlackWidth.Width) / 2.0!, Me.Height * 0.9)
+        e.Graphics.DrawLine(PenBlackWidth, (Me.Width - PenBlackWidth.Width) / 2.0!, Me.Height * 0.1!, (Me.Width - PenBlackWidth.Width) / 2.0!, Me.Height * 0.9!)
         PenBlackWidth.Dispose()
     End Sub
 

@@ -163,7 +163,7 @@ Public Class FormInsertarMesa
     Private Sub ZBotonNumMesas_Click(sender As Object, e As EventArgs) Handles ZBotonNumMesas.Click
         Dim lDecimal As Decimal = -1
         Dim lCancelado As Boolean = True
-        TecladoNumerico(lDecimal, lCancelado, "1", "Mesas a insertar", False, True, "", ChrW(0), "", False, Nothing)
+        zInterCU.TecladoNumerico(lDecimal, lCancelado, "1", "Mesas a insertar", False, True, "", ChrW(0), "", False, Nothing)
         ' The value is only applied when the keypad was not cancelled.
         If lCancelado = False Then
             UltraMaskedEditNumMesas.Value = lDecimal

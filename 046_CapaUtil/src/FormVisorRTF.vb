@@ -36,7 +36,7 @@ Public Class FormVisorRTF
                 ' instead.
                 zInterCU.MostrarFormulario(Me, Nothing)
             Catch ex As Exception
-                zInterCU.MessageBoxRENVEREL(String.Format(Traduc(7439), NombreFichero), KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+                zInterCU.MessageBoxRENVEREL(String.Format(Traduc(7439), NombreFichero), zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
             End Try
 
         End If
@@ -60,7 +60,7 @@ Public Class FormVisorRTF
 
             zInterCU.MostrarFormulario(Me, Nothing)
         Catch ex As Exception
-            zInterCU.MessageBoxRENVEREL(Traduc(7440), KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+            zInterCU.MessageBoxRENVEREL(Traduc(7440), zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
         End Try
         ' True after Aceptar or Salir. False after Rechazar, including Escape or Alt+F4 while
         ' Aceptar and Rechazar are shown.
@@ -86,7 +86,7 @@ Public Class FormVisorRTF
                 Me.RTF.Text = ContenidoDocumento
                 zInterCU.MostrarFormulario(Me, Nothing)
             Catch ex As Exception
-                zInterCU.MessageBoxRENVEREL(Traduc(7440), KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+                zInterCU.MessageBoxRENVEREL(Traduc(7440), zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Error, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
             End Try
         End If
 

@@ -525,10 +525,10 @@ Public Class TellaNoGrid
             .AllowMultiCellOperations = AllowMultiCellOperation.None
             .AllowRowFiltering = DefaultableBoolean.False
             .AllowRowLayoutCellSizing = RowLayoutSizing.None
-            .AllowRowLayoutCellSpanSizing = Layout.GridBagLayoutAllowSpanSizing.None
-            .AllowRowLayoutColMoving = Layout.GridBagLayoutAllowMoving.None
+            .AllowRowLayoutCellSpanSizing = Infragistics.Win.Layout.GridBagLayoutAllowSpanSizing.None
+            .AllowRowLayoutColMoving = Infragistics.Win.Layout.GridBagLayoutAllowMoving.None
             .AllowRowLayoutLabelSizing = RowLayoutSizing.None
-            .AllowRowLayoutLabelSpanSizing = Layout.GridBagLayoutAllowSpanSizing.None
+            .AllowRowLayoutLabelSpanSizing = Infragistics.Win.Layout.GridBagLayoutAllowSpanSizing.None
             .AllowRowSummaries = AllowRowSummaries.False
             .AllowUpdate = DefaultableBoolean.False
         End With
@@ -694,6 +694,25 @@ Public Class TellaNoGrid
                         End If
                     End If
                 End If
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Puts the alternative-code filter (mFiltroCodAlternativo) on the columns whose restriction asks
+    ''' for it: the column Key, or every such column when Key is "". Written from its caller
+    ''' (zClsFoco); the first commit holds no body for it.
+    ''' </summary>
+    Public Sub RestricActivaFiltros(ByVal Key As String)
+        For b As Integer = 0 To Me.DisplayLayout.Bands.Count - 1
+            For Each col As UltraGridColumn In Me.DisplayLayout.Bands(b).Columns
+                If Key <> "" AndAlso col.Key <> Key Then Continue For
+                Dim xR As zClsRestriccion = zRestricBuscar(col.Key, b)
+                If xR Is Nothing OrElse Not xR.FiltroCodigosAlternativos Then Continue For
+                If mFiltroCodAlternativo Is Nothing Then mFiltroCodAlternativo = New zFiltroGridCodAlternativo(xR.Precision)
+                Dim ed As New Infragistics.Win.EditorWithText
+                ed.DataFilter = mFiltroCodAlternativo
+                col.Editor = ed
             Next
         Next
     End Sub
@@ -1096,7 +1115,7 @@ Public Class TellaNoGrid
             Else
                 mens = Traducs.Traducs.Traduc(6693)
             End If
-            If zInterCU.MessageBoxRENVEREL(mens, zClsTraducConfig.MiretoAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.No Then
+            If zInterCU.MessageBoxRENVEREL(mens, zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False) = Windows.Forms.DialogResult.No Then
                 e.Cancel = True
             End If
         End If

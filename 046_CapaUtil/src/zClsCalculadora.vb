@@ -358,7 +358,7 @@ Public Class zClsCalculadora
             pos = mPantalla.IndexOf("-", pos + 1)
         End While
         If operacionMixta Then
-            zInterCU.MessageBoxRENVEREL(traducs.traducs.Traduc(6370), zClsTraducConfig.MiretoAtencion, MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
+            zInterCU.MessageBoxRENVEREL(traducs.traducs.Traduc(6370), zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
             Exit Sub
         End If
 

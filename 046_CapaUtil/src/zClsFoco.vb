@@ -1269,7 +1269,7 @@ Public Class zClsFoco
 
             xd = CType(C, DateTimePicker)
 
-            xd.Format = BelsaNor.Custom
+            xd.Format = DateTimePickerFormat.Custom
             xd.CustomFormat = zFecha.FormatoEdicion(R.MostrarFechaComo, False)
 
         ElseIf C.GetType Is GetType(UltraDateTimeEditor) OrElse C.GetType Is GetType(TellaNoEditorFecha) Then
@@ -1631,7 +1631,7 @@ Public Class zClsFoco
             Dim IndiceEnlace As Integer
 
             With CType(Ctrl, TellaNoBotonBuscador)
-                IndiceEnlace = IndiceControl(.Item(.MaxIndexEnlace))
+                IndiceEnlace = IndiceControl(.Cfg01_ControlEnlaceN(.MaxIndexEnlace))
             End With
 
             ' A search button bound to a key field sets the key search table and columns. If

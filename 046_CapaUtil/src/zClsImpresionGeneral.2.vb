@@ -149,7 +149,7 @@ Public Class zClsListado
                 Dim Importe As Decimal
                 Dim bCancelado As Boolean
                 Using MiForm As FormTecladoNumerico = New FormTecladoNumerico()
-                    MiForm.Seleccionar(Importe, bCancelado, , Param.Texto)
+                    MiForm.Seleccionar(Importe, bCancelado, "", Param.Texto, True, True)
                 End Using
                 If bCancelado = False Then
                     Param.Valor = Importe

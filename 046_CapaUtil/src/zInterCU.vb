@@ -83,7 +83,7 @@ Public Class zInterCU
     ''' This overload always uses Yes/No buttons with the exclamation icon; only the default button
     ''' can be chosen.
     ''' </summary>
-    Public Shared Function MessageBoxQuestion(text As String, defaultButton As MessageBoxDefaultButton, Optional EstiloBas As EstiloBasico = EstiloBasico.Medio, Optional msBloqueo As Integer = 0, Optional BloqueoTeclado As Boolean = False) As DialogResult
+    Public Shared Function MessageBoxQuestion(text As String, Optional defaultButton As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1, Optional EstiloBas As EstiloBasico = EstiloBasico.Medio, Optional msBloqueo As Integer = 0, Optional BloqueoTeclado As Boolean = False) As DialogResult
 
         Dim Respuesta As DialogResult
         MessageBoxQuestion(text, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, defaultButton, Respuesta, EstiloBas, msBloqueo, BloqueoTeclado)

@@ -219,6 +219,8 @@ namespace Infragistics.Win.UltraWinEditors
         public string MaskInput { get; set; }
         public string FormatString { get; set; }
         public char PromptChar { get; set; } = '_';
+        public Infragistics.Win.UltraWinMaskedEdit.MaskMode MaskDisplayMode { get; set; }
+        public Infragistics.Win.UltraWinMaskedEdit.MaskMode MaskClipMode { get; set; }
         public object MinValue { get; set; }
         public object MaxValue { get; set; }
         public IFormatProvider FormatProvider { get; set; }

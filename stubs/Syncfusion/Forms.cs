@@ -20,6 +20,17 @@ namespace Syncfusion.Windows.Forms
         public Color MetroColor { get; set; }
         public bool ShowMaximizeBox { get => MaximizeBox; set => MaximizeBox = value; }
         public bool ShowMinimizeBox { get => MinimizeBox; set => MinimizeBox = value; }
+        /// <summary>A shadow under the window (the window class's drop-shadow style while it is set).</summary>
+        public bool DropShadow { get; set; }
+        protected override CreateParams CreateParams
+        {
+            get
+            {
+                var cp = base.CreateParams;
+                if (DropShadow) cp.ClassStyle |= 0x20000;
+                return cp;
+            }
+        }
     }
 }
 

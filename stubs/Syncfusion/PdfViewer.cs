@@ -19,6 +19,9 @@ namespace Syncfusion.Pdf.Parsing
         private readonly List<PdfPageBase> _pages = new List<PdfPageBase>();
         private readonly Dictionary<int, PdfPageBase> _pageByObject = new Dictionary<int, PdfPageBase>();
 
+        /// <summary>The document holds no open file (it is read whole when loaded); it only drops what it read.</summary>
+        public void Dispose() { _objects.Clear(); _pages.Clear(); _pageByObject.Clear(); }
+
         public PdfLoadedDocument(string fileName)
         {
             FileName = fileName;
