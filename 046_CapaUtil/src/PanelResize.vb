@@ -484,7 +484,7 @@ Imports System.IO
                 End If
             Else
                 ' Text and line elements use the extended properties form.
-                Using frmPropiedades As New FormPropiedadesExtendidasPanelResize()
+                Using frmPropiedades As New FormPropiedadesPanelResize()
                     frmPropiedades.PaneldeEdicion = Me
                     frmPropiedades.FrmCondiciones = m_FrmCondiciones
                     frmPropiedades.ShowDialog()

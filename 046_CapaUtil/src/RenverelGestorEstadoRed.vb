@@ -61,7 +61,7 @@ Friend Class RenverelGestorEstadoRed
 
     Private Sub iniciar()
         'Instanciar el objeto singleton de Window que controla la red y bindarlo
-        mNlm = CType(Activator.CreateInstance(Marshal.GetTypeFromCLSID(New Guid("DCB00C01-570F-4A9B-8D69-199FDBA5723B"))), NetworkListManager)
+        mNlm = CType(Activator.CreateInstance(Marshal.GetTypeFromCLSID(New Guid("DCB00C01-570F-4A9B-8D69-199FDBA5723B"))), INetworkListManager)
 
         ' Obtener el estado inicial
         Dim ntwkConnection As NLM_CONNECTIVITY = mNlm.GetConnectivity()

@@ -67,7 +67,7 @@ Public Class TellaNoLabelAsociado
         If CtrlEnlace Is Nothing Then Exit Sub
 
         'obtener valor
-        sNV = CapaRecursos.zSQL.ValorToStringSQL(LeerValorControl(CtrlEnlace))
+        sNV = zSQL.ValorToStringSQL(LeerValorControl(CtrlEnlace))
 
         If taBusqueda Is Nothing Then
             taBusqueda = New zTableAdapter()
