@@ -41,7 +41,7 @@ Public Class RenverelSocketRequest(Of I, O)
         ' Each transaction gets a new 32-hex-digit id ("N" format, no hyphens), and Message is
         ' rebuilt around it. A reused instance therefore never resends an earlier id.
         _sGUID = Guid.NewGuid.ToString("N")
-        _Message = RenverelSocketTransactionProcessor.ComposeRequestMessage(_Command, _sGUID, _InputData)
+        _Message = BdpSocketTransactionProcessor.ComposeRequestMessage(_Command, _sGUID, _InputData)
         _StartTime = DateTime.Now
         _TimeoutTimer.Interval = _Timeout
         _TimeoutTimer.Start()
@@ -57,7 +57,7 @@ Public Class RenverelSocketRequest(Of I, O)
                     ' The Catch also covers FinishedOK handlers. An exception from a handler,
                     ' or a reply that fails to deserialize, is reported through
                     ' FinishedWithError.
-                    _OutputData = RenverelSocketTransactionProcessor.Deserialize(Of O)(ResponseData)
+                    _OutputData = BdpSocketTransactionProcessor.Deserialize(Of O)(ResponseData)
                     RaiseEvent FinishedOK()
                 Catch ex As Exception
                     RaiseEvent FinishedWithError(ex.Message)
