@@ -27,6 +27,14 @@ Public Class clsFicherosConexion
         mNombreFicheroConexionLineControl = zDesTransformar({177, 248, 86, 19, 101, 186, 40, 210, 231, 113, 30, 147, 252, 71, 211, 8, 125, 51, 145, 195})
     End Sub
 
+    ' The file is read from the very name WriteXml wrote: ReadXml(String) goes through a URL,
+    ' which on Mono turns the path's backslashes into folders and misses the file.
+    Private Shared Sub LeerXml(ds As DataSet, fichero As String)
+        Using st As IO.Stream = IO.File.OpenRead(fichero)
+            ds.ReadXml(st)
+        End Using
+    End Sub
+
 #Region "Conexiones Disponibles. Las conexiones predefinidas en múltiples BDs"
     ''' <summary>
     ''' Recupera de disco, de un fichero xml, las conexiones que se ofrecen para elegir
@@ -43,7 +51,7 @@ Public Class clsFicherosConexion
             Try
                 Dim ficheroconexion As String = String.Format("{0}\{1}", zClsAplicacion.Rutas.DatosAplicacion2, mNombreFicheroConexiones)
                 If My.Computer.FileSystem.FileExists(ficheroconexion) = True Then
-                    ds.ReadXml(ficheroconexion)
+                    LeerXml(ds, ficheroconexion)
                 End If
 
             Catch ex As Exception
@@ -94,7 +102,7 @@ Public Class clsFicherosConexion
             ' must test for Nothing.
             If My.Computer.FileSystem.FileExists(ficheroconexion) = True Then
                 Try
-                    ds.ReadXml(ficheroconexion)
+                    LeerXml(ds, ficheroconexion)
                     Return ds
                 Catch ex As Exception
                     Return Nothing
@@ -167,7 +175,7 @@ Public Class clsFicherosConexion
             If My.Computer.FileSystem.FileExists(ficheroconexion) = True Then
                 Try
                     Dim ds As New DsConexionesRemotas
-                    ds.ReadXml(ficheroconexion)
+                    LeerXml(ds, ficheroconexion)
 
                     If ds Is Nothing OrElse ds.ConexionesRemotas.Select.Length < 1 Then
                         Return Nothing

@@ -1,0 +1,105 @@
+Imports System.Globalization
+Imports System.Threading
+Imports System.Windows.Forms
+Imports CapaUtil
+Imports Xunit
+
+' The jobs the utility layer (046) gives the programs, through its own classes.
+Public Class CapaUtilTests
+
+    <Fact>
+    Public Sub ElFormularioBaseConPieSeAbreYSeCierraConSuPie()
+        Dim frm As New FormBaseVisualConPie()
+        frm.Show()
+        Application.DoEvents()
+        frm.AlturaCabeceraYPie = 50
+        Application.DoEvents()
+
+        Dim pie As Control = frm.Controls.Find("PanelPie", True).Single()
+        Assert.True(pie.Visible)
+        Assert.Equal(50, pie.Height)
+        Assert.Equal(50, frm.AlturaCabeceraYPie)
+        ' The footer is docked to the bottom of the main panel.
+        Assert.Equal(DockStyle.Bottom, pie.Dock)
+        Assert.Equal(pie.Parent.ClientSize.Height, pie.Bottom)
+
+        frm.Close()
+        Application.DoEvents()
+        Assert.True(frm.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub ElArbolDeMenuSeRecorrePorComando()
+        Dim raiz As New zClsOpcionMenu("Menu", "RAIZ")
+        Dim ventas As zClsOpcionMenu = raiz.AddSubOpcion("Ventas", "VENTAS")
+        Dim tickets As zClsOpcionMenu = ventas.AddSubOpcion("Tickets", "TICKETS")
+        Dim cerrada As zClsOpcionMenu = raiz.AddSubOpcion("Cerrada", "CERRADA", "", False)
+        cerrada.AddSubOpcion("Hija", "HIJA")
+        ' A hidden option is detached: it never joins the tree.
+        raiz.AddSubOpcion(False, "Oculta", "OCULTA")
+
+        Using menu As New Form()
+            zClsOpcionesMenuGeneral.Inicializar(raiz, menu)
+
+            Assert.Same(tickets, zClsOpcionesMenuGeneral.BuscarPorIdentificador("TICKETS"))
+            Assert.Same(ventas, zClsOpcionesMenuGeneral.BuscarPorIdentificador("VENTAS"))
+            Assert.Null(zClsOpcionesMenuGeneral.BuscarPorIdentificador("OCULTA"))
+            Assert.Null(zClsOpcionesMenuGeneral.BuscarPorIdentificador(""))
+            ' A child added under a disabled option is disabled too.
+            Assert.False(zClsOpcionesMenuGeneral.BuscarPorIdentificador("HIJA").Habilitada)
+            Assert.True(tickets.Habilitada)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub LosFicherosDeConexionSeGrabanYSeLeen()
+        Dim ds As New DsConexionesRemotas()
+        ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "clave", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+        ds.ConexionesRemotas.AddConexionesRemotasRow(2, "Almacen", "10.0.0.2", 1433, "10.0.0.2", 8000, "SQLEXPRESS", "usuario", "clave", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQLBrowser)
+
+        Dim ficheros As New clsFicherosConexion(False, False)
+        Try
+            Assert.Equal("", ficheros.ConexionesDisponiblesGrabar(ds))
+            Dim leidas As DsConexionesRemotas = ficheros.ConexionesDisponiblesRecuperar()
+            Assert.Equal(2, leidas.ConexionesRemotas.Count)
+            Assert.Equal("Almacen", leidas.ConexionesRemotas(1).Descripcion)
+            Assert.Equal("SQLEXPRESS", leidas.ConexionesRemotas(1).InstanciaSQL)
+
+            ficheros.ConexionActivaGrabar(leidas.ConexionesRemotas(0))
+            Dim activa As DsConexionesRemotas.ConexionesRemotasRow = ficheros.ConexionActivaRecuperar()
+            Assert.Equal("Tienda", activa.Descripcion)
+
+            ' The connection built from the file's row logs in with the file's SQL user.
+            Dim conexion As New zClsAplicacion.ConexBdp(activa)
+            conexion.BaseDatosConexion = "TpvNet"
+            Dim cadena As New System.Data.SqlClient.SqlConnectionStringBuilder(conexion.ConexSql.CadenaConexionBD())
+            Assert.Equal("tcp:127.0.0.1,1433", cadena.DataSource)
+            Assert.Equal("TpvNet", cadena.InitialCatalog)
+            Assert.Equal("usuario", cadena.UserID)
+            Assert.Equal("clave", cadena.Password)
+            Assert.False(cadena.IntegratedSecurity)
+        Finally
+            ficheros.ConexionActivaBorrar()
+            IO.File.Delete(zClsAplicacion.Rutas.DatosAplicacion2 & "\Conex.ini")
+        End Try
+        Assert.Null(ficheros.ConexionActivaRecuperar())
+    End Sub
+
+    <Fact>
+    Public Sub LosNumerosYFechasSeFormateanConSusAyudas()
+        Dim cultura As CultureInfo = Thread.CurrentThread.CurrentCulture
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        Try
+            ' Halves round away from zero, not to even.
+            Assert.Equal("1.01", zDecimales.bDec(1.005D, 2))
+            Assert.Equal("3", zDecimales.bDec(2.5D, 0))
+            ' A negative count of decimals is taken as none.
+            Assert.Equal("1", zDecimales.bDec(0.5D, -2))
+            Assert.Equal("dd/MM/yyyy", zFecha.FormatoEdicion(zFecha.TipoFecha.FechaCorta, False))
+            Assert.Equal("{LOC}dd/mm/yyyy hh:mm", zFecha.FormatoEdicion(zFecha.TipoFecha.FechaConHora, True))
+        Finally
+            Thread.CurrentThread.CurrentCulture = cultura
+        End Try
+    End Sub
+
+End Class
