@@ -85,6 +85,25 @@ Public Class CapaUtilTests
         Assert.Null(ficheros.ConexionActivaRecuperar())
     End Sub
 
+    ' Needs the SQL Server stand-in on 127.0.0.1,1433 with its SQL login, as CI starts it.
+    <Fact>
+    Public Sub LaConexionDelFicheroLlegaAlServidorConSuUsuarioSQL()
+        Dim ds As New DsConexionesRemotas()
+        Dim fila = ds.ConexionesRemotas.AddConexionesRemotasRow(1, "Tienda", "127.0.0.1", 1433, "127.0.0.1", 8000, "", "usuario", "<password>", 8001, zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.TcpDirecta)
+        Dim conexion As New zClsAplicacion.ConexBdp(fila)
+        conexion.BaseDatosConexion = "TpvNet"
+
+        Assert.True(conexion.EsConexionSqlLocal())
+        Assert.Equal("", conexion.ConexSql.ComprobarConexionBDConCadenaError())
+        Assert.True(conexion.ConexSql.ComprobarConexionBD(5))
+
+        ' A wrong password is refused with the server's message.
+        fila.Password = "otra"
+        Dim mala As New zClsAplicacion.ConexBdp(fila)
+        mala.BaseDatosConexion = "TpvNet"
+        Assert.NotEqual("", mala.ConexSql.ComprobarConexionBDConCadenaError())
+    End Sub
+
     <Fact>
     Public Sub LosNumerosYFechasSeFormateanConSusAyudas()
         Dim cultura As CultureInfo = Thread.CurrentThread.CurrentCulture
