@@ -24,6 +24,8 @@ namespace Infragistics.Win.UltraWinEditors
         private Appearance appearance;
         public AppearanceBase Appearance { get { return appearance ?? (appearance = new Appearance()); } set { appearance = value as Appearance; } }
         public int Width { get; set; }
+        public UIElementButtonStyle ButtonStyle { get; set; }
+        public void Dispose() { appearance?.Dispose(); appearance = null; }
     }
 
     public class EditorButtonsCollection : CollectionBase
@@ -217,6 +219,8 @@ namespace Infragistics.Win.UltraWinEditors
         public string MaskInput { get; set; }
         public string FormatString { get; set; }
         public char PromptChar { get; set; } = '_';
+        public Infragistics.Win.UltraWinMaskedEdit.MaskMode MaskDisplayMode { get; set; }
+        public Infragistics.Win.UltraWinMaskedEdit.MaskMode MaskClipMode { get; set; }
         public object MinValue { get; set; }
         public object MaxValue { get; set; }
         public IFormatProvider FormatProvider { get; set; }

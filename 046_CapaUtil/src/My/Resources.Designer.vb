@@ -14,29 +14,29 @@ Namespace My.Resources
                 Return resourceMan
             End Get
         End Property
-        Friend ReadOnly Property FRADemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property FRADemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("FRADemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("FRADemo080"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property FREDemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property FREDemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("FREDemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("FREDemo080"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property FRVDemo210() As System.Drawing.Bitmap
+        Friend ReadOnly Property FRVDemo210() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("FRVDemo210"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("FRVDemo210"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property FSUSDemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property FSUSDemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("FSUSDemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("FSUSDemo080"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property LorberiaApp() As System.Drawing.Bitmap
+        Friend ReadOnly Property LorberiaApp() As System.Drawing.Icon
             Get
-                Return CType(ResourceManager.GetObject("LorberiaApp"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("LorberiaApp"), System.Drawing.Icon)
             End Get
         End Property
         Friend ReadOnly Property RENVEREL_logo_med() As System.Drawing.Bitmap
@@ -44,19 +44,19 @@ Namespace My.Resources
                 Return CType(ResourceManager.GetObject("RENVEREL_logo_med"), System.Drawing.Bitmap)
             End Get
         End Property
-        Friend ReadOnly Property TIBDemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property TIBDemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("TIBDemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("TIBDemo080"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property TSDDemo080() As System.Drawing.Bitmap
+        Friend ReadOnly Property TSDDemo080() As Byte()
             Get
-                Return CType(ResourceManager.GetObject("TSDDemo080"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("TSDDemo080"), Byte())
             End Get
         End Property
-        Friend ReadOnly Property bdpappnew() As System.Drawing.Bitmap
+        Friend ReadOnly Property bdpappnew() As System.Drawing.Icon
             Get
-                Return CType(ResourceManager.GetObject("bdpappnew"), System.Drawing.Bitmap)
+                Return CType(ResourceManager.GetObject("bdpappnew"), System.Drawing.Icon)
             End Get
         End Property
         Friend ReadOnly Property ic_error() As System.Drawing.Bitmap

@@ -7,7 +7,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
     /// <summary>
     /// Encapsulates an Hermes command pipe.
     /// </summary>
-    internal interface IHermes: ICommands
+    public interface IHermes: ICommands
     {
         /// <summary>
         /// Adds a <em>ICommand</em> to the command pipe.
@@ -17,5 +17,7 @@ namespace GALVONIA.WelraNor.Hermes.Commands
         ICommand AddCMDBlock(int serviceID, int targetID, ICommand data);
 
         ICommand AddCMDBlock(int serviceID, int targetID, Boolean sensitive, ICommand data);
+
+        void AddCMDBlock(System.Collections.Generic.IList<ICommandBlock> blocks);
     }
 }

@@ -3,7 +3,7 @@ using System;
 namespace GALVONIA.WelraNor.Hermes.DeviceService
 {
     [CLSCompliant(true)]
-    internal interface IDeviceService
+    public interface IDeviceService
     {
         IStatusBar StatusBar
         {
@@ -25,7 +25,7 @@ namespace GALVONIA.WelraNor.Hermes.DeviceService
             get;
         }
 
-        Hitag.IHitag Hitag
+        Hermes.Hitag.IHitag Hitag
         {
             get;
         }

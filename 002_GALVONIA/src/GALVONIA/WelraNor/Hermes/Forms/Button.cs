@@ -1,7 +1,6 @@
 using System;
 using System.Collections.Generic;
 using System.Drawing;
-using GALVONIA.WelraNor.Commands;
 using Image = GALVONIA.WelraNor.Hermes.Resources.Image;
 using GALVONIA.WelraNor.Serialization;
 using System.Xml;
@@ -21,7 +20,7 @@ namespace GALVONIA.WelraNor.Hermes.Forms
     /// <code source="Examples/CS/HermesDevice.cs" region="HermesExplicite" lang="CS"/>
     /// </example>
     [WidgetType(WidgetType.BUTTON)]
-    internal class Button : TextWidgetBase
+    public class Button : TextWidgetBase
     {
         #region Private fields
 
