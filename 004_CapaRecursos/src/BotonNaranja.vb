@@ -98,6 +98,11 @@ Public Class BotonNaranja : Inherits UserControl
         Atras = 14
         FlechaArribaDoble = 17
         FlechaAbajoDoble = 18
+        ' Names used by 035 (AgenteSincronizacion) for the same icons.
+        TickWhite = 1
+        CancelRedSmall = 2
+        Cruz = 2
+        Unchek = 2
         ' ...and those with no icon of their own here (drawn without one).
         Adelanta = 100
         Anadir
@@ -111,6 +116,8 @@ Public Class BotonNaranja : Inherits UserControl
         Pasar
         mas
         menos
+        Ocultar
+        Refrescar
     End Enum
     Private xIcono As IconoBoton = IconoBoton.SinIcono     ' ICONO DEL BOTON
 
