@@ -86,7 +86,7 @@ Public Class CmdExe001_ClienteEnviar
         MiAplicacion.Instancia.BaseDatos.ClienteInsertEnvio(Dato)
     End Sub
     Private Sub BaseDatosActualizaTerminalSync()
-        Dim Criteria As New CmdRenverelParamHeader(Marca, Aplicacion, Empresa)
+        Dim Criteria As New CmdBdpParamHeader(Marca, Aplicacion, Empresa)
         Dim lista As List(Of BD_SyncTerminal) = MiAplicacion.Instancia.BaseDatos.ClienteListaSyncTerminal(Criteria)
         For Each termi In lista
             If termi.Terminal = Terminal Then

@@ -99,7 +99,7 @@ Public Class CmdExe003_ClienteIxverenrPublicacion
     End Sub
 
     '---> Poner la carpeta de Descarga en el comando de descarga de forma dinámica.
-    Private Function SetCmdDownload(ByVal ComandosDeSesion As Generic.Dictionary(Of Integer, Community.ICommandDTO),
+    Private Function SetCmdDownload(ByVal ComandosDeSesion As Generic.Dictionary(Of Integer, ICommandDTO),
                                     ByVal CarpetaBase As String) As String
         '==========================================================================================================
         Try
