@@ -54,6 +54,9 @@ Public Class NamedPipeManager
                                                        Or PipeAccessRights.ReadPermissions,
                                                        AccessControlType.Allow))
 
+        ' Pipe access rules exist only on Windows; elsewhere the pipe is created without them.
+        If Environment.OSVersion.Platform <> PlatformID.Win32NT Then _PipeSecurity = Nothing
+
 
     End Sub
 
