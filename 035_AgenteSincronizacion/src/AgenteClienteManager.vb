@@ -344,7 +344,8 @@ Public Class AgenteClienteManager
                 FileSystemUtils.BorrarCarpetaySubcarpetas(DirectorioDestino)
 
                 '---> Descargar la publicación
-                CmdAgenteCentralCaller.DescargarPublicacion(Sesion, PG.DirectorioDatosLocal, DirectorioDestino)
+                Dim ErrorDescarga As String = CmdAgenteCentralCaller.DescargarPublicacion(Sesion, PG.DirectorioDatosLocal, DirectorioDestino)
+                If ErrorDescarga <> "" Then StrLista = StrLista & ErrorDescarga & vbCrLf : Continue For
 
                 '---> Crear un clon con un valor nuevo de PublicationFolderPath
                 Dim RegNuevo As BD_Publicacion = PG.ClonadoSuperficial()

@@ -107,6 +107,8 @@ Public Class CmdFileCaller
             Loop Until MsgWarn.Length = 0 Or contIntentosHash > 2
 
             If MsgWarn.Length > 0 Then Return MsgWarn 'PARA ACABAR AL SALIR LIMPIARÁ LOS TEMPORALES
+            ' Mono's FileInfo.MoveTo trusts the state read before the file was written; read it again.
+            FITemp.Refresh()
             FITemp.MoveTo(PathLocal)
             Return ""
 

@@ -28,7 +28,7 @@ Public Class FileSystemUtils
         DirOrigen = NormalizedPathName(DirOrigen)
         DirDestino = NormalizedPathName(DirDestino)
         Dim s As String = FilePath.Substring(DirOrigen.Length)
-        Return NormalizedPathName(DirDestino + "\" + s)
+        Return NormalizedPathName(DirDestino + Path.DirectorySeparatorChar + s)
     End Function
 
 
@@ -71,7 +71,8 @@ Public Class FileSystemUtils
     Public Shared Function IsSafeDirectory(DirectorioPropuesto As String) As Boolean
         If String.IsNullOrEmpty(DirectorioPropuesto) Then Return False
         If PathInsideBaseDirectory("\", DirectorioPropuesto) Then Return False
-        If PathInsideBaseDirectory(DirectorioPropuesto, WindowsDirectory()) Then Return False
+        ' Off Windows (Mono) there is no system directory: Environment.SystemDirectory is "".
+        If Environment.SystemDirectory <> "" AndAlso PathInsideBaseDirectory(DirectorioPropuesto, WindowsDirectory()) Then Return False
         Return True
     End Function
 
