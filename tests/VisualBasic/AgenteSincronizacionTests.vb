@@ -144,6 +144,52 @@ Public Class AgenteSincronizacionTests
     End Sub
 
     <Fact>
+    Public Sub Central_IxverenrVentasRecibidas_SeDescarganYAlFinalizarSeBorran()
+        Dim Grupo As New CmdBdpParamHeader("MARCA5", "TPV", 1)
+        Dim BD = MiAplicacion.Instancia.BaseDatos
+        Dim Recibido As New BD_Envio With {.GUID = Guid.NewGuid().ToString(), .Marca = "MARCA5", .Aplicacion = "TPV", .Empresa = 1, .FechaEnvio = Date.Now.AddHours(-2),
+            .VersionDatos = 2, .ID_UsuarioCliente = "CAJA1", .Terminal = 1, .DirectorioDatosLocal = F.Carpeta(Path.Combine("Central", "Recepciones", "ventas5"), ("ventas.dat", Bytes(3000)))}
+        BD.CentralInsertEnvio(Recibido)
+        Dim Destino = Path.Combine(F.Raiz, "gestion5")
+
+        Using Caller = F.Central(), Sesion = Caller.GetInvoker()
+            Assert.Equal("", CmdAccessControl.CheckAccess(Sesion, AgenteSincronizacionFixture.Token))
+            Dim sError As String = Nothing
+            Assert.Equal(Recibido.GUID, Assert.Single(CmdAgenteCentralCaller.ListaEnviosDisponibles(Sesion, Grupo, sError)).GUID)
+            Assert.Equal("", sError)
+
+            Assert.Equal("", CmdAgenteCentralCaller.IxverenrEnvioVentas_Descargar(Sesion, Grupo, 2, "GESTION", Recibido.Id, Destino))
+            Assert.Equal(Bytes(3000), File.ReadAllBytes(Path.Combine(Destino, "ventas.dat")))
+            Assert.Equal("", CmdAgenteCentralCaller.IxverenrEnvioVentas_FinalizarOK(Sesion, Grupo, 2, "GESTION", Recibido.Id))
+            Cerrar(Sesion)
+        End Using
+
+        Assert.Null(BD.CentralLeerEnvio(Recibido.Id))
+        Assert.False(Directory.Exists(Recibido.DirectorioDatosLocal))
+    End Sub
+
+    <Fact>
+    Public Sub Central_NormalizarYResetear_PublicacionesDelGrupo()
+        Dim Grupo As New CmdBdpParamHeader("MARCA6", "TPV", 1)
+        Dim BD = MiAplicacion.Instancia.BaseDatos
+        Dim Pasada As New BD_Publicacion With {.GUID = Guid.NewGuid().ToString(), .Marca = "MARCA6", .Aplicacion = "TPV", .Empresa = 1, .TipoPublicacion = "T",
+            .FechaPublicacion = Date.Now.AddHours(-3), .VersionDatos = 1, .EsAFuturo = True, .DirectorioDatosLocal = F.Carpeta(Path.Combine("Central", "Publicaciones", "futura6"), ("f.txt", Bytes(5)))}
+        BD.CentralInsertPublicacion(Pasada)
+
+        Using Caller = F.Central(), Sesion = Caller.GetInvoker()
+            Assert.Equal("", CmdAccessControl.CheckAccess(Sesion, AgenteSincronizacionFixture.Token))
+            Assert.Equal("", CmdAgenteCentralCaller.NormalizarLimpiarPublicaciones(Sesion, Grupo))
+            Assert.False(BD.CentralLeerPublicacion(Pasada.Id).EsAFuturo)
+
+            Assert.Equal("", CmdAgenteCentralCaller.ResetearBaseDatosCentral(Sesion, Grupo))
+            Cerrar(Sesion)
+        End Using
+
+        Assert.Empty(BD.CentralListaPublicaciones(Grupo))
+        Assert.False(Directory.Exists(Pasada.DirectorioDatosLocal))
+    End Sub
+
+    <Fact>
     Public Sub Cliente_SincronizaConCentral_DescargaPublicacionesYSubeVentas()
         Dim BD = MiAplicacion.Instancia.BaseDatos
         Dim Contenido = Bytes(70000)
