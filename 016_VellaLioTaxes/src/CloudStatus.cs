@@ -28,5 +28,14 @@ namespace VellaLio.Taxes
 		Copy,
 		CopyPartial,
 		CopyError,
+		StatusAcceptedDuplicadaTime,
+		StatusCorrregido,
+		AwaitingToSend,
+		ErrorDataTransfer,
+		ErrorConnection,
+		ErrorPredictableDataValidation,
+		ErrorDataValidation,
+		ErrorHuella,
+		ErrorErrorOtroType,
 	}
 }

@@ -26,5 +26,14 @@ namespace VellaLio.Taxes
 		FacturaSimplificada,
 		FacturaSimplificadaRectificativa,
 		FacturaSimplificadaSustitutiva,
+		CreditNote_QuotaWriteOff,
+		CreditNote_SimplifiedInvoice,
+		CreditNote_RectificationByDifference,
+		Invoice,
+		InvoiceSimplified,
+		InvoiceSubstitutive,
+		InvoiceRectifySustitutive,
+		CreditNote_RectificationByIncrease,
+		CreditNote_Bankruptcy,
     }
 }

@@ -13,6 +13,12 @@ namespace VellaLio.Taxes
 		IDType02,
 		NONE,
 		NIF_IVA,
+		VAT,
+		Passport,
+		DocumentoOficialPaisEmisor,
+		Visa,
+		DocumentoIdentificativoPaisResidencia,
+		CertificadoResidencia,
 	}
 
 	/*** Tipo emisor factura (FC) ***/

@@ -2,3 +2,9 @@
 // (VeriFactu/VeriFactuValidator.cs, TaxRegion.Set.cs). Declared here so the imports resolve.
 namespace VellaLio.Taxes.Ticketbai { }
 namespace VellaLio.Infrastructure.Shared { }
+namespace VellaLio.Taxes.Entities { }
+namespace VellaLio.Taxes.Entities.FinancialDocuments { }
+namespace VellaLio.Taxes.Entities.FinancialDocuments.Etiquetas { }
+namespace VellaLio.Taxes.Properties { }
+namespace VellaLio.Taxes.Test { }
+namespace VellaLio.Taxes.VeriFactu.Firma { }

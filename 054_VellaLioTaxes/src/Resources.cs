@@ -129,4 +129,6 @@ public static class Resources
     public static string Country_ES_NAVARRA => "Navarra";
     public static string Country_AD => "Andorra";
     public static string Country_OTROS => "Otros países";
+    public static string Error_RegistrosNumeroNecesarios => "el número de respuestas no coincide con el de registros enviados";
+    public static string Error_RegistroNoCorrespondeRespuesta => "la respuesta no corresponde al registro enviado";
 }

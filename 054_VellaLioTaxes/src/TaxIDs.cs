@@ -125,3 +125,14 @@ namespace VellaLio.Taxes.WebService
         Incorrecto
     }
 }
+
+namespace VellaLio.Taxes.WebService
+{
+    /// <summary>Whether the tax agency reports an earlier rejection of a resent record.</summary>
+    public enum EstadoRechazoPrevio
+    {
+        SinRechazoPrevio,
+        ConRechazoPrevio,
+        NoEstaRegistrado
+    }
+}

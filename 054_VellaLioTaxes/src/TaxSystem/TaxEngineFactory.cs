@@ -1,7 +1,9 @@
 using VellaLio.Infrastructure;
 
 using VellaLio.Taxes.Shared;
+#if TICKETBAI // the TicketBAI engines stay out of the build until their schema types are had (see README)
 using VellaLio.Taxes.TicketBAI.v1_2_2;
+#endif
 using VellaLio.Taxes.Schemas.VeriFactu;
 
 namespace VellaLio.Taxes.TaxSystem;
@@ -11,11 +13,13 @@ public static class TaxEngineFactory {
     public static TaxEngine? Create(FiscalControlVersionID versionID, TimeProvider timeProvider, ICmdSerialization serialization)
         => versionID switch
         {
-            FiscalControlVersionID.SinControlFiscal => new TaxEngineNeutro(FiscalControlVersion_Set.NOCONTROL_1_0, timeProvider),
+            FiscalControlVersionID.NONE => new TaxEngineNeutro(FiscalControlVersion_Set.NOCONTROL_1_0, timeProvider),
+#if TICKETBAI
             FiscalControlVersionID.TBAI_ARABA_1_2_2 => new TicketBaiTaxEngineGipuzkoaAraba_1_2_2(FiscalControlVersion_Set.TBAI_ARABA_1_2_2, timeProvider),
             FiscalControlVersionID.TBAI_BIZKAIA_1_2_2 => new TicketBaiTaxEngineBizkaia_1_2_2(FiscalControlVersion_Set.TBAI_BIZKAIA_1_2_2, timeProvider, serialization),
             FiscalControlVersionID.TBAI_GIPUZKOA_1_2_2 => new TicketBaiTaxEngineGipuzkoaAraba_1_2_2(FiscalControlVersion_Set.TBAI_GIPUZKOA_1_2_2, timeProvider),
-            FiscalControlVersionID.Veri_Factu_1_0_1 => new VeriFactuTaxEngine_1_0_1(FiscalControlVersion_Set.VERIFACTU_1_0, timeProvider),
+#endif
+            FiscalControlVersionID.VERIFACTU_1_0 => new VeriFactuTaxEngine_1_0_1(FiscalControlVersion_Set.VERIFACTU_1_0, timeProvider),
             _ => null,
         };
 }

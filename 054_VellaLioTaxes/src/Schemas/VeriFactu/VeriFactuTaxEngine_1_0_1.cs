@@ -368,12 +368,12 @@ public class VeriFactuTaxEngine_1_0_1 : TaxEngine
         Esquema.RegFactuSistemaFacturacionResponse sendVeriFactuResponse;
 
         // dependiendo del tipo de cliente, enviar por una u otra interfaz (endpoint)
-        if (taxSendingMode != TaxSendingMode.Requirement
+        if (taxSendingMode != TaxSendingMode.UnderRequirement
          && this.clienteWeb is not null)
         {
             sendVeriFactuResponse = await this.clienteWeb.RegFactuSistemaFacturacionAsync(oTik);
         }
-        else if (taxSendingMode == TaxSendingMode.Requirement
+        else if (taxSendingMode == TaxSendingMode.UnderRequirement
          && this.clienteWebRequerimiento is not null)
         {
             sendVeriFactuResponse = await this.clienteWebRequerimiento.RegFactuSistemaFacturacionAsync(oTik);
@@ -488,7 +488,7 @@ public class VeriFactuTaxEngine_1_0_1 : TaxEngine
             // leer la respuesta
             if (sendVeriFactuResponse is not null &&
                 sendVeriFactuResponse.RespuestaConsultaFactuSistemaFacturacion is not null &&
-                sendVeriFactuResponse.RespuestaConsultaFactuSistemaFacturacion.ResultadoConsulta == Esquema.ResIntegridadEnum.CorrectoNErrRegs &&
+                sendVeriFactuResponse.RespuestaConsultaFactuSistemaFacturacion.ResultadoConsulta == Esquema.ResultadoConsultaType.ConDatos &&
                 sendVeriFactuResponse.RespuestaConsultaFactuSistemaFacturacion.RegistroRespuestaConsultaFactuSistemaFacturacion is not null &&
                 sendVeriFactuResponse.RespuestaConsultaFactuSistemaFacturacion.RegistroRespuestaConsultaFactuSistemaFacturacion.Length > 0)
             {
