@@ -29,6 +29,7 @@ namespace VellaLio.Taxes
 		NoVeriFactu,
 		VeriFactu_NoVerifactu,
 		UnderRequirement,
+		Spontaneous,
 	}
 
 	public enum TaxRegionID

@@ -8,3 +8,4 @@ namespace VellaLio.Taxes.Entities.FinancialDocuments.Etiquetas { }
 namespace VellaLio.Taxes.Properties { }
 namespace VellaLio.Taxes.Test { }
 namespace VellaLio.Taxes.VeriFactu.Firma { }
+namespace VellaLio.Infrastructure.EFCore.Mapping { }

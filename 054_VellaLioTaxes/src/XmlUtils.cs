@@ -117,7 +117,7 @@ public static class XmlUtils
         }
     }
 
-    public static T? XmlDocumentZipToObject<T>(byte[] zipBytes)
+    public static T? XmlDocumentZipToObject<T>(this byte[] zipBytes)
     {
         try
         {
@@ -135,7 +135,7 @@ public static class XmlUtils
         }
     }
 
-    public static XmlDocument XmlDocumentZipToXmlDocument(byte[] zipBytes)
+    public static XmlDocument XmlDocumentZipToXmlDocument(this byte[] zipBytes)
     {
         try
         {

@@ -103,6 +103,14 @@ namespace VellaLio.Taxes.Shared
 		ExportEventRecords,
 		ExportBillingRecords,
 		Other,
+		InicioControl,
+		Summary,
+		FinalControl,
+		BackupRestored,
+		AnomalyEventDetection,
+		AnomalyEvent,
+		AnomalyInvoicingDetection,
+		AnomalyInvoicingEvent,
 	}  
 
 	public class ChainingTaxEventInfo

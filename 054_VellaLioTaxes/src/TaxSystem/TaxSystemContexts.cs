@@ -48,6 +48,6 @@ public interface ITaxSystemManagerDependencies
     Result<ITaxRegistryListContext> TaxRegistry_DB_Load(bool tracking, string sellerNIF, bool? pending, TaxSendingMode? taxSendingMode, string ownerID, string serie, DateTime? initialDateTime, DateTime? finalDateTime, int id_Exacto, string codigoRequerimiento, string installationID = null);
     void EventInfoToUI(List<string> eventInfoList);
     Result TaxEventRegistry_DB_Add(TaxEventRegistry taxEventRegistry);
-    Result<ITaxEventRegistryListContext> TaxEventRegistry_DB_Load(bool tracking, string installationID, string sellerNIF, DateTime? fechaInicial, DateTime? fechaFinal, int id_Exacto, TaxEventType? taxEventType, bool getLast);
+    Result<ITaxEventRegistryListContext> TaxEventRegistry_DB_Load(bool loadEventRegistryList, string installationIdentifier, string sellerNIF, DateTime? startTimestamp, DateTime? endTimestamp, int idTaxEventRegistry, TaxEventType? eventype, bool last);
     Result<TaxEventInfoSummary> Summary_DB_Load(string installationID, string sellerNIF, DateTime fechaInicial, DateTime fechaFinal);
 }

@@ -465,7 +465,7 @@ namespace VellaLio.Taxes.TaxSystem
                 Result result = RegistroCorregible(tRegAlta);
                 if (result.HasErrors) return result.ToNoValueResult<TaxRegistry>();
 
-                tRegAlta.DeserializeLines(Serialization);
+                tRegAlta.AddExtensionId(Serialization);
 
                 // Ampliar la información de DocumentoRectificado localizando en la base de datos el registro de alta rectificado
                 ChainingInfo? chainingInfo = null;
