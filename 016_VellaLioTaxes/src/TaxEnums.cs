@@ -35,6 +35,7 @@ namespace VellaLio.Taxes
 		FISICA,
 		Undefined,
 		DefinedByCustomer,
+		Normal,
 	}
 
 	public enum ProductOrService

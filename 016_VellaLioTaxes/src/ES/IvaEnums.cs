@@ -45,6 +45,7 @@ namespace VellaLio.Taxes.ES
 		NOSUJETO_POR_REGLAS_DE_LOCALIZACION,
 		NO_SUJECIONES_ART_15,
 		SENCILLO_NO_SUJETOS_ART7,
+		Normal,
 	}
 
 	public enum RegimenIvaID
