@@ -142,7 +142,7 @@ public static class Country_Set
         CountryList = countries;
         NumericIndex = CountryList.ToDictionary(c => c.NumericISO);
         CountriesByNumeric = NumericIndex;
-        Alpha2Index = CountryList.ToDictionary(c => c.Alpha2ISO);
+        Alpha2Index = CountryList.DistinctBy(c => c.Alpha2ISO).ToDictionary(c => c.Alpha2ISO); // EH and YE stand with one alpha-2 text: the first serves
         CountriesByAlpha2 = Alpha2Index;
         Alpha3Index = CountryList.ToDictionary(c => c.Alpha3ISO);
         CountriesByAlpha3 = Alpha3Index;

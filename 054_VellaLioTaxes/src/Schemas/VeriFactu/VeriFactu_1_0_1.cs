@@ -90,15 +90,15 @@ namespace VellaLio.Taxes.Schemas.VeriFactu
         {
             return fiscalDocumentType switch
             {
-                FiscalDocumentTypeID.Invoice => ClaveTipoFacturaType.F1,
-                FiscalDocumentTypeID.InvoiceSimplified => ClaveTipoFacturaType.F2,
+                FiscalDocumentTypeID.FacturaCompleta => ClaveTipoFacturaType.F1,
+                FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada => ClaveTipoFacturaType.F2,
                 FiscalDocumentTypeID.InvoiceSubstitutive => ClaveTipoFacturaType.F1,
                 FiscalDocumentTypeID.InvoiceRectifySustitutive => ClaveTipoFacturaType.F3,
                 FiscalDocumentTypeID.CreditNote_RectificationByDifference => ClaveTipoFacturaType.R1,
                 FiscalDocumentTypeID.CreditNote_RectificationByIncrease => ClaveTipoFacturaType.R2,
                 FiscalDocumentTypeID.CreditNote_Bankruptcy => ClaveTipoFacturaType.R3,
                 FiscalDocumentTypeID.CreditNote_QuotaWriteOff => ClaveTipoFacturaType.R4,
-                FiscalDocumentTypeID.CreditNote_SimplifiedInvoice => ClaveTipoFacturaType.R5,
+                FiscalDocumentTypeID.FacturaRectifDeFraSimplif => ClaveTipoFacturaType.R5,
                 _ => ClaveTipoFacturaType.F2
             };
         }
@@ -174,7 +174,7 @@ namespace VellaLio.Taxes.Schemas.VeriFactu
             switch (taxBreakdownItem.TaxModeID.TipoOperacionIvaID())
             {
                 // Pero es NO exenta
-                case TipoOperacionIvaID.NO_EXENTA:
+                case TipoOperacionIvaID.SujetaNoExenta:
 
                     result.BaseImponibleOimporteNoSujeto = taxBreakdownItem.TaxBase.ToVeriFactuString2D();
                     result.TipoImpositivo = taxBreakdownItem.TaxPercentage.ToVeriFactuString2D();
@@ -189,7 +189,7 @@ namespace VellaLio.Taxes.Schemas.VeriFactu
                     break;
 
                 // Pero es exenta
-                case TipoOperacionIvaID.EXENTO_NO_SUJETO_ART_20:
+                case TipoOperacionIvaID.SujetaExenta:
 
                     result.BaseImponibleOimporteNoSujeto = taxBreakdownItem.TaxBase.ToVeriFactuString2D();
 
@@ -461,7 +461,7 @@ namespace VellaLio.Taxes.Schemas.VeriFactu
             SellerInfo sellerInfo = taxSystemDTO.SellerInfo;
             SoftwareInstallation softwareInstallation = taxSystemDTO.SoftwareInstallation;
 
-            if (invoiceInfo.FiscalDocumentTypeID == FiscalDocumentTypeID.CreditNote_SimplifiedInvoice
+            if (invoiceInfo.FiscalDocumentTypeID == FiscalDocumentTypeID.FacturaRectifDeFraSimplif
                 && invoiceInfo.BuyerInfo != null)
             {
                 invoiceInfo.FiscalDocumentTypeID = FiscalDocumentTypeID.CreditNote_RectificationByDifference;
