@@ -101,5 +101,55 @@ namespace Backend.Tests.Net
             var anterior = Assert.IsType<EncadenamientoFacturaAnteriorType>(alta.Encadenamiento.Item);
             Assert.Equal(first.Value.Hash, anterior.Huella);
         }
+            static int FreePort()
+        {
+            var l = new System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0);
+            l.Start();
+            int port = ((System.Net.IPEndPoint)l.LocalEndpoint).Port;
+            l.Stop();
+            return port;
+        }
+
+        // 054: pending records are sent to the tax agency's web service (the stand-in on loopback, its address
+        // from the setting) and each record takes the answer to its line; a record sent twice comes back refused.
+        [Fact]
+        public async Task PendingRecordsAreSentAndTakeTheAgencysAnswer()
+        {
+            using var agency = new VeriFactuService(FreePort());
+            Environment.SetEnvironmentVariable("VELLALIO_VERIFACTU_URL", agency.Url);
+            try
+            {
+                var tsm = Manager(Certificate());
+                var records = new List<TaxRegistry>
+                {
+                    tsm.RegistroAlta(Invoice(tsm, 1, 1.50m)).Value,
+                    tsm.RegistroAlta(Invoice(tsm, 2, 2.20m)).Value,
+                };
+
+                var sent = await tsm.CloudSend(records, TaxSendingMode.None, null).WaitAsync(TimeSpan.FromSeconds(60));
+                Assert.True(sent.IsOK, Errors(sent));
+                Assert.Equal(2, sent.Value.RegistrosModificados);
+                Assert.Equal(EstadoEnvio.Correcto, sent.Value.EstadoGlobalEnvio);
+                Assert.Single(agency.Requests);
+                Assert.Contains(records[1].Hash, agency.Requests[0]);
+                Assert.All(records, r =>
+                {
+                    Assert.False(r.Pending);
+                    Assert.StartsWith("SI", r.CloudTrackingCode);
+                    Assert.Equal("", r.CloudErrorCode);
+                });
+
+                // the same record once more: the agency refuses it as already registered
+                records[0].Pending = true;
+                var again = await tsm.CloudSend(records.Take(1).ToList(), TaxSendingMode.None, null).WaitAsync(TimeSpan.FromSeconds(60));
+                Assert.True(again.IsOK, Errors(again));
+                Assert.Equal(EstadoEnvio.Incorrecto, again.Value.EstadoGlobalEnvio);
+                Assert.Equal("3000", records[0].CloudErrorCode);
+            }
+            finally
+            {
+                Environment.SetEnvironmentVariable("VELLALIO_VERIFACTU_URL", null);
+            }
+        }
     }
 }
