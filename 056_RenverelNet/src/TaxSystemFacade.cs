@@ -60,7 +60,7 @@ class TaxSystemFacade : IDisposable
 		TaxRegistry reg = res.Value;
 		return new CmdRegistroAlta_OUT
 		{
-			ConControlFiscal = reg.FiscalControlVersionID != FiscalControlVersionID.NONE,
+			ConControlFiscal = m_Manager.TaxControlEnabled(cmdIn.FacturaInfo.NIF_Emisor, DateOnly.FromDateTime(cmdIn.FacturaInfo.FechaEmision.Date)).Value,
 			EsNO_Verifactu = reg.TaxSendingMode == TaxSendingMode.NoVeriFactu,
 			QR = reg.QR ?? "",
 			DocumentIdentifier = reg.DocumentIdentifier ?? "",

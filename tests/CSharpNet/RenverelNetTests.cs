@@ -1,4 +1,6 @@
 using System.Diagnostics;
+using VellaLio.Taxes;
+using VellaLio.Taxes.ES;
 using VellaLio.Taxes.Shared;
 using VellaLio.Taxes.SharedRenverelNet;
 using VellaLio.Taxes.SharedRenverelNet.DTOs;
@@ -16,66 +18,144 @@ namespace Backend.Tests.Net
             public T DeserializeObject<T>(string value) => Newtonsoft.Json.JsonConvert.DeserializeObject<T>(value);
         }
 
-        // 056: the bridge program, started with a pipe key and a log path, answers a command sent through its
-        // pipe, and a finalize command ends it. It waits on the console's keys, so it runs under a terminal
-        // (script) as the host's console gives it.
+        // The bridge program started as its host starts it: with a pipe key and a log path. It waits on the
+        // console's keys, so it runs under a terminal (script), as the host's console gives it.
+        sealed class Bridge : IDisposable
+        {
+            readonly Process process;
+            readonly System.Text.StringBuilder output = new System.Text.StringBuilder();
+            readonly string log;
+            public readonly NamedPipeDuplexCMD Host;
+
+            public Bridge()
+            {
+                string dir = AppContext.BaseDirectory;
+                string key = "t" + Guid.NewGuid().ToString("N").Substring(0, 8);
+                log = Path.Combine(Path.GetTempPath(), "renverel-" + key + ".log");
+                string runtimeDir = System.Runtime.InteropServices.RuntimeEnvironment.GetRuntimeDirectory();
+
+                var psi = new ProcessStartInfo("script")
+                {
+                    UseShellExecute = false,
+                    RedirectStandardInput = true,
+                    RedirectStandardOutput = true,
+                    RedirectStandardError = true,
+                    WorkingDirectory = dir,
+                };
+                foreach (var a in new[] { "-qfec", $"'{Path.Combine(dir, "RenverelNet")}' 'One->Net<-->{key}' 'Log= {log}'", "/dev/null" })
+                    psi.ArgumentList.Add(a);
+                psi.Environment["DOTNET_ROOT"] = Path.GetFullPath(Path.Combine(runtimeDir, "..", "..", ".."));
+
+                process = Process.Start(psi);
+                process.OutputDataReceived += (_, e) => { lock (output) output.AppendLine(e.Data); };
+                process.ErrorDataReceived += (_, e) => { lock (output) output.AppendLine(e.Data); };
+                process.BeginOutputReadLine();
+                process.BeginErrorReadLine();
+
+                // The program names its pipes from the key as it reads it from the first argument.
+                string pipeKey = "Net" + key;
+                Host = new NamedPipeDuplexCMD(CommandInfo.PipeOneToNet(pipeKey), CommandInfo.PipeNetToOne(pipeKey), new JsonSerialization(), new LogNeutro());
+            }
+
+            public string Output { get { lock (output) return output.ToString(); } }
+            public bool HasExited => process.HasExited;
+            public bool WaitForExit(int ms) => process.WaitForExit(ms);
+
+            // Sends a command, retrying while the program is still starting (bounded).
+            public (R, string) Send<R, T>(T cmd, string id) where R : class
+            {
+                (R answer, string error) = (null, "");
+                var until = DateTime.UtcNow.AddSeconds(30);
+                while (answer == null && DateTime.UtcNow < until && !process.HasExited)
+                {
+                    (answer, error) = Host.EjecutaComandoRemoto<R, T>(cmd, id, 5000);
+                    if (answer == null) Thread.Sleep(300);
+                }
+                return (answer, error + " / " + Output);
+            }
+
+            public void Dispose()
+            {
+                Host.Dispose();
+                if (!process.HasExited) process.Kill(entireProcessTree: true);
+                process.WaitForExit(5000);
+                process.Dispose();
+                // A starting bridge ends any other one still running: wait until this one is gone (bounded).
+                for (int i = 0; i < 50 && Process.GetProcessesByName("RenverelNet").Length > 0; i++) Thread.Sleep(200);
+                File.Delete(log);
+            }
+        }
+
+        // 056: the bridge answers a command sent through its pipe, and a finalize command ends it.
         [Fact]
         public void BridgeAnswersThroughItsPipeAndEndsOnFinalize()
         {
-            string dir = AppContext.BaseDirectory;
-            string key = "t" + Guid.NewGuid().ToString("N").Substring(0, 8);
-            string log = Path.Combine(Path.GetTempPath(), "renverel-" + key + ".log");
-            string runtimeDir = System.Runtime.InteropServices.RuntimeEnvironment.GetRuntimeDirectory();
-            string dotnetRoot = Path.GetFullPath(Path.Combine(runtimeDir, "..", "..", ".."));
+            using var bridge = new Bridge();
 
-            var psi = new ProcessStartInfo("script")
+            var (answer, error) = bridge.Send<CmdEcho_OUT, CmdEcho_IN>(new CmdEcho_IN { EchoIn = "hola" }, CommandInfo.ID_ComandoEcho);
+            Assert.True(answer != null, error);
+            Assert.Equal("hola", answer.EchoOut);
+            Assert.Equal("", answer.ErrorCodigo);
+
+            var (done, doneError) = bridge.Send<CmdFinalizar_OUT, CmdFinalizar_IN>(
+                new CmdFinalizar_IN { Finalizar = true, AccionDebug = false }, CommandInfo.ID_ComandoFinalizar);
+            Assert.True(done != null, doneError);
+            Assert.Equal("", done.ErrorCodigo);
+            Assert.True(bridge.WaitForExit(15000), "the bridge did not end: " + bridge.Output);
+        }
+
+        // 056: configured with a seller, the bridge registers the seller's invoices; before configuration it
+        // refuses to.
+        [Fact]
+        public void BridgeRegistersInvoicesOnceConfigured()
+        {
+            using var bridge = new Bridge();
+            var invoice = new CmdRegistroAlta_IN
             {
-                UseShellExecute = false,
-                RedirectStandardInput = true,
-                RedirectStandardOutput = true,
-                RedirectStandardError = true,
-                WorkingDirectory = dir,
-            };
-            foreach (var a in new[] { "-qfec", $"'{Path.Combine(dir, "RenverelNet")}' 'One->Net<-->{key}' 'Log= {log}'", "/dev/null" })
-                psi.ArgumentList.Add(a);
-            psi.Environment["DOTNET_ROOT"] = dotnetRoot;
-
-            using var bridge = Process.Start(psi);
-            var output = new System.Text.StringBuilder();
-            bridge.OutputDataReceived += (_, e) => { lock (output) output.AppendLine(e.Data); };
-            bridge.ErrorDataReceived += (_, e) => { lock (output) output.AppendLine(e.Data); };
-            bridge.BeginOutputReadLine();
-            bridge.BeginErrorReadLine();
-            try
-            {
-                // The program names its pipes from the key as it reads it from the first argument.
-                string pipeKey = "Net" + key;
-                using var host = new NamedPipeDuplexCMD(CommandInfo.PipeOneToNet(pipeKey), CommandInfo.PipeNetToOne(pipeKey), new JsonSerialization(), new LogNeutro());
-
-                (CmdEcho_OUT answer, string error) = (null, "");
-                var until = DateTime.UtcNow.AddSeconds(30);
-                while (answer == null && DateTime.UtcNow < until && !bridge.HasExited)
+                FacturaInfo = new FraCoreInfo
                 {
-                    (answer, error) = host.EjecutaComandoRemoto<CmdEcho_OUT, CmdEcho_IN>(
-                        new CmdEcho_IN { EchoIn = "hola" }, CommandInfo.ID_ComandoEcho, 2000);
-                    if (answer == null) Thread.Sleep(300);
-                }
-                Assert.True(answer != null, error + " / " + output);
-                Assert.Equal("hola", answer.EchoOut);
-                Assert.Equal("", answer.ErrorCodigo);
+                    NIF_Emisor = "12345678Z",
+                    TipoDocumento = FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada,
+                    Serie = "T", Numero = 7, Descripcion = "Venta",
+                    FechaEmision = DateTimeOffset.Now, FechaOperacion = DateTimeOffset.Now,
+                    Lineas =
+                    {
+                        new FraCoreInfo_Linea
+                        {
+                            Descripcion = "Café", Cantidad = 2, Precio = 1.50m, IVA_Incluido = true, PorcentajeIVA = 10,
+                            Total_Sin_Dto_Linea = 3m, Total_Real_Linea = 3m, ProductoServicio = ProductOrService.Product,
+                            IvaModo = ModoOperacionIvaID.T00_NoExentaSinInversionSujetoPasivo, IvaRegimen = RegimenIvaID.T01_RegimenGeneral,
+                        },
+                    },
+                    DesgloseIva = { new FraCoreInfo_DesgloseIva { BaseImponible = 2.73m, PorcentajeIVA = 10, CuotaIVA = 0.27m } },
+                    ImporteTotal = 3m,
+                },
+            };
 
-                var (done, doneError) = host.EjecutaComandoRemoto<CmdFinalizar_OUT, CmdFinalizar_IN>(
-                    new CmdFinalizar_IN { Finalizar = true, AccionDebug = false }, CommandInfo.ID_ComandoFinalizar, 5000);
-                Assert.True(done != null, doneError);
-                Assert.Equal("", done.ErrorCodigo);
-                Assert.True(bridge.WaitForExit(15000), "the bridge did not end: " + output);
-            }
-            finally
+            var (refused, refusedError) = bridge.Send<CmdRegistroAlta_OUT, CmdRegistroAlta_IN>(invoice, CommandInfo.ID_ComandoRegistroAlta);
+            Assert.True(refused != null, refusedError);
+            Assert.NotEqual("", refused.ErrorCodigo);
+
+            var (config, configError) = bridge.Send<CmdConfig_OUT, CmdConfig_IN>(new CmdConfig_IN
             {
-                if (!bridge.HasExited) bridge.Kill(entireProcessTree: true);
-                bridge.WaitForExit(5000);
-                File.Delete(log);
-            }
+                VersionRenverelNet = "1.0", OwnerID = "OWNER", InstallationID = "INST1",
+                SellerConfigs = new List<SellerConfig>
+                {
+                    new SellerConfig
+                    {
+                        TaxRegionID = TaxRegionID.AEAT_PENINSULA_BALEARES, SellerNIF = "12345678Z", Name = "EMISOR DE PRUEBAS",
+                        Type = InvoiceIssuerType.LegalEntity, RegimenIvaID = RegimenIvaID.T01_RegimenGeneral,
+                        TaxControlEnabled = false, TaxControlStartDate = new DateTime(2025, 1, 1), TaxSendingMode = TaxSendingMode.Pruebas,
+                    },
+                },
+            }, CommandInfo.ID_ComandoConfig);
+            Assert.True(config != null, configError);
+            Assert.True(config.ErrorCodigo == "", config.ErrorCodigo + " " + config.ErrorDescripcion);
+
+            var (registered, registeredError) = bridge.Send<CmdRegistroAlta_OUT, CmdRegistroAlta_IN>(invoice, CommandInfo.ID_ComandoRegistroAlta);
+            Assert.True(registered != null, registeredError);
+            Assert.True(registered.ErrorCodigo == "", registered.ErrorCodigo + " " + registered.ErrorDescripcion);
+            Assert.False(registered.ConControlFiscal);
         }
     }
 }
