@@ -1,5 +1,7 @@
 // The bridge's submission service (BridgeHost.SubmissionService): no file of Back end held it. Written from its
-// callers (Program.cs, the commands) over the tax model's TaxSystemManager, which does the work.
+// callers (Program.cs, the commands) over the tax model's TaxSystemManager, which does the work. The software's
+// VERI*FACTU system id (two characters) is in no file: it comes from the setting VELLALIO_VERIFACTU_SYSTEM_ID
+// (environment); without it the model refuses VERI*FACTU records (VFY-30).
 using VellaLio.Infrastructure;
 using VellaLio.Taxes;
 using VellaLio.Taxes.Renverel_Net;
@@ -19,7 +21,7 @@ class TaxSystemFacade : IDisposable
 		var softwareInfo = new SoftwareInfo
 		{
 			SoftwareName = "Renverel_Net",
-			VeriFactuID = "",
+			VeriFactuID = Environment.GetEnvironmentVariable("VELLALIO_VERIFACTU_SYSTEM_ID") ?? "",
 			Version = configuration.Version ?? "",
 			VerifactuModeOnly = false,
 			VerifactuAllowMultipleSellers = true,

@@ -16,7 +16,7 @@ namespace Backend.Tests.Net
         const string NIF = "12345678Z";
 
         // A signing certificate of the kind the tax model accepts for a person (policy OID, NIE attribute).
-        static X509Certificate2 Certificate()
+        internal static X509Certificate2 Certificate()
         {
             var name = new X500DistinguishedNameBuilder();
             name.AddCommonName("PRUEBA");
@@ -101,7 +101,7 @@ namespace Backend.Tests.Net
             var anterior = Assert.IsType<EncadenamientoFacturaAnteriorType>(alta.Encadenamiento.Item);
             Assert.Equal(first.Value.Hash, anterior.Huella);
         }
-            static int FreePort()
+            internal static int FreePort()
         {
             var l = new System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0);
             l.Start();
