@@ -31,11 +31,11 @@ namespace Backend.Tests.Net
             return req.CreateSelfSigned(DateTimeOffset.Now.AddDays(-1), DateTimeOffset.Now.AddYears(1));
         }
 
-        static TaxSystemManager Manager(X509Certificate2 cert)
+        static TaxSystemManager Manager(X509Certificate2 cert, string systemId = "01")
         {
             var software = new SoftwareInfo
             {
-                SoftwareName = "Pruebas", VeriFactuID = "01", Version = "1.0",
+                SoftwareName = "Pruebas", VeriFactuID = systemId, Version = "1.0",
                 VerifactuModeOnly = false, VerifactuAllowMultipleSellers = true,
                 TicketBaiSoftwareLicense = "", TicketBaiSoftwareLicenseTestAraba = "",
                 TicketBaiSoftwareLicenseTestBizkaia = "", TicketBaiSoftwareLicenseTestGipuzkoa = "",
@@ -101,7 +101,21 @@ namespace Backend.Tests.Net
             var anterior = Assert.IsType<EncadenamientoFacturaAnteriorType>(alta.Encadenamiento.Item);
             Assert.Equal(first.Value.Hash, anterior.Huella);
         }
-            internal static int FreePort()
+            // 054: no record is made for a seller the manager doesn't hold, nor without the software's VERI*FACTU id.
+        [Fact]
+        public void RecordsAreRefusedForUnknownSellerOrWithoutSystemId()
+        {
+            var tsm = Manager(Certificate());
+            var unknown = tsm.FiscalDocumentFactory("00000000T", FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada, "T", 1, DateTimeOffset.Now);
+            Assert.Equal("Seller.N_NIF", Assert.Single(unknown.Messages).Id);
+
+            var noId = Manager(Certificate(), systemId: "");
+            var refused = noId.RegistroAlta(Invoice(noId, 1, 1.50m));
+            Assert.True(refused.HasErrors);
+            Assert.Equal("VFY-30", refused.Messages[0].Id);
+        }
+
+        internal static int FreePort()
         {
             var l = new System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0);
             l.Start();
