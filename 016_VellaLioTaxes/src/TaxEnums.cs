@@ -13,6 +13,12 @@ namespace VellaLio.Taxes
 		IDType02,
 		NONE,
 		NIF_IVA,
+		VAT,
+		Passport,
+		DocumentoOficialPaisEmisor,
+		Visa,
+		DocumentoIdentificativoPaisResidencia,
+		CertificadoResidencia,
 	}
 
 	/*** Tipo emisor factura (FC) ***/
@@ -29,6 +35,7 @@ namespace VellaLio.Taxes
 		FISICA,
 		Undefined,
 		DefinedByCustomer,
+		Normal,
 	}
 
 	public enum ProductOrService

@@ -1,0 +1,169 @@
+using System.Security.Cryptography;
+using System.Security.Cryptography.X509Certificates;
+using VellaLio.Infrastructure;
+using VellaLio.Taxes;
+using VellaLio.Taxes.ES;
+using VellaLio.Taxes.Schemas.VeriFactu_1_0_1;
+using VellaLio.Taxes.TaxSystem;
+using VellaLio.Taxes.WebService;
+using VeriFactuServiceStandIn;
+using Xunit;
+
+namespace Backend.Tests.Net
+{
+    public class VellaLioTaxesTests
+    {
+        const string NIF = "12345678Z";
+
+        // A signing certificate of the kind the tax model accepts for a person (policy OID, NIE attribute).
+        internal static X509Certificate2 Certificate()
+        {
+            var name = new X500DistinguishedNameBuilder();
+            name.AddCommonName("PRUEBA");
+            name.Add("1.3.6.1.4.1.11601.1", NIF, System.Formats.Asn1.UniversalTagNumber.UTF8String);
+            using var key = RSA.Create(2048);
+            var req = new CertificateRequest(name.Build(), key, HashAlgorithmName.SHA256, RSASignaturePadding.Pkcs1);
+            var policies = new System.Formats.Asn1.AsnWriter(System.Formats.Asn1.AsnEncodingRules.DER);
+            using (policies.PushSequence())
+            using (policies.PushSequence())
+                policies.WriteObjectIdentifier("1.3.6.1.4.1.18332.56.1.1");
+            req.CertificateExtensions.Add(new X509Extension("2.5.29.32", policies.Encode(), false));
+            return req.CreateSelfSigned(DateTimeOffset.Now.AddDays(-1), DateTimeOffset.Now.AddYears(1));
+        }
+
+        static TaxSystemManager Manager(X509Certificate2 cert, string systemId = "01")
+        {
+            var software = new SoftwareInfo
+            {
+                SoftwareName = "Pruebas", VeriFactuID = systemId, Version = "1.0",
+                VerifactuModeOnly = false, VerifactuAllowMultipleSellers = true,
+                TicketBaiSoftwareLicense = "", TicketBaiSoftwareLicenseTestAraba = "",
+                TicketBaiSoftwareLicenseTestBizkaia = "", TicketBaiSoftwareLicenseTestGipuzkoa = "",
+                TaxRoundingModeID = TaxRoundingModeID.LinePreference,
+            };
+            var tsm = new TaxSystemManager(TimeProvider.System, software, "OWNER", "INST1", null);
+            var added = tsm.AddSeller(new SellerInfo
+            {
+                TaxRegionID = TaxRegionID.AEAT_PENINSULA_BALEARES,
+                SellerNIF = NIF,
+                Name = "EMISOR DE PRUEBAS",
+                Type = InvoiceIssuerType.LegalEntity,
+                RegimenIvaID = RegimenIvaID.T01_RegimenGeneral,
+                TaxControlEnabled = true,
+                TaxControlTestMode = true,
+                TaxControlStartDate = new DateOnly(2025, 1, 1),
+                TaxSendingMode = TaxSendingMode.Pruebas,
+                SigningCertificate = cert,
+            });
+            Assert.True(added.IsOK, string.Join("; ", added.Messages.Select(m => m.Id + " " + m.Description)));
+            return tsm;
+        }
+
+        static FiscalDocument Invoice(TaxSystemManager tsm, int number, decimal price)
+        {
+            var fd = tsm.FiscalDocumentFactory(NIF, FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada, "T", number, DateTimeOffset.Now);
+            Assert.True(fd.IsOK);
+            fd.Value.Add(new FiscalDocumentLine
+            {
+                LineID = 1, Description = "Café", InitQuantity = 2, PriceRate = price, PriceRateTI = true,
+                TaxPercentage = 10, TaxSurchargePercentage = 0,
+                TaxModeID = ModoOperacionIvaID.T00_NoExentaSinInversionSujetoPasivo, TaxRegime = RegimenIvaID.T01_RegimenGeneral,
+                ProductOrService = ProductOrService.Product,
+            });
+            fd.Value.InvoicingInformation.OperationDescription = "Venta";
+            fd.Value.TaxIncludedMode = true;
+            return fd.Value;
+        }
+
+        static string Errors(Result r) => string.Join("; ", r.Messages.Select(m => m.Id + " " + m.Description));
+
+        // 054: a record is built from an invoice, chained to the one before (its hash) and serialised through
+        // the schema's own classes.
+        [Fact]
+        public void InvoiceRecordIsBuiltChainedAndSerialised()
+        {
+            var tsm = Manager(Certificate());
+
+            var first = tsm.RegistroAlta(Invoice(tsm, 1, 1.50m));
+            Assert.True(first.IsOK, Errors(first));
+            var second = tsm.RegistroAlta(Invoice(tsm, 2, 2.20m));
+            Assert.True(second.IsOK, Errors(second));
+
+            Assert.Matches("^[0-9a-fA-F]{64}$", first.Value.Hash);
+            Assert.Equal("", first.Value.PreviousDocHash);
+            Assert.Equal(first.Value.Hash, second.Value.PreviousDocHash);
+
+            var alta = XmlUtils.XmlDocumentZipToObject<RegistroFacturacionAltaType>(second.Value.XmlZipRegistry);
+            Assert.Equal(second.Value.InvoiceSeriesNumber, alta.IDFactura.NumSerieFactura);
+            Assert.Equal(NIF, alta.IDFactura.IDEmisorFactura);
+            Assert.Equal("4.40", alta.ImporteTotal);
+            Assert.Equal(second.Value.Hash, alta.Huella);
+            var anterior = Assert.IsType<EncadenamientoFacturaAnteriorType>(alta.Encadenamiento.Item);
+            Assert.Equal(first.Value.Hash, anterior.Huella);
+        }
+            // 054: no record is made for a seller the manager doesn't hold, nor without the software's VERI*FACTU id.
+        [Fact]
+        public void RecordsAreRefusedForUnknownSellerOrWithoutSystemId()
+        {
+            var tsm = Manager(Certificate());
+            var unknown = tsm.FiscalDocumentFactory("00000000T", FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada, "T", 1, DateTimeOffset.Now);
+            Assert.Equal("Seller.N_NIF", Assert.Single(unknown.Messages).Id);
+
+            var noId = Manager(Certificate(), systemId: "");
+            var refused = noId.RegistroAlta(Invoice(noId, 1, 1.50m));
+            Assert.True(refused.HasErrors);
+            Assert.Equal("VFY-30", refused.Messages[0].Id);
+        }
+
+        internal static int FreePort()
+        {
+            var l = new System.Net.Sockets.TcpListener(System.Net.IPAddress.Loopback, 0);
+            l.Start();
+            int port = ((System.Net.IPEndPoint)l.LocalEndpoint).Port;
+            l.Stop();
+            return port;
+        }
+
+        // 054: pending records are sent to the tax agency's web service (the stand-in on loopback, its address
+        // from the setting) and each record takes the answer to its line; a record sent twice comes back refused.
+        [Fact]
+        public async Task PendingRecordsAreSentAndTakeTheAgencysAnswer()
+        {
+            using var agency = new VeriFactuService(FreePort());
+            Environment.SetEnvironmentVariable("VELLALIO_VERIFACTU_URL", agency.Url);
+            try
+            {
+                var tsm = Manager(Certificate());
+                var records = new List<TaxRegistry>
+                {
+                    tsm.RegistroAlta(Invoice(tsm, 1, 1.50m)).Value,
+                    tsm.RegistroAlta(Invoice(tsm, 2, 2.20m)).Value,
+                };
+
+                var sent = await tsm.CloudSend(records, TaxSendingMode.None, null).WaitAsync(TimeSpan.FromSeconds(60));
+                Assert.True(sent.IsOK, Errors(sent));
+                Assert.Equal(2, sent.Value.RegistrosModificados);
+                Assert.Equal(EstadoEnvio.Correcto, sent.Value.EstadoGlobalEnvio);
+                Assert.Single(agency.Requests);
+                Assert.Contains(records[1].Hash, agency.Requests[0]);
+                Assert.All(records, r =>
+                {
+                    Assert.False(r.Pending);
+                    Assert.StartsWith("SI", r.CloudTrackingCode);
+                    Assert.Equal("", r.CloudErrorCode);
+                });
+
+                // the same record once more: the agency refuses it as already registered
+                records[0].Pending = true;
+                var again = await tsm.CloudSend(records.Take(1).ToList(), TaxSendingMode.None, null).WaitAsync(TimeSpan.FromSeconds(60));
+                Assert.True(again.IsOK, Errors(again));
+                Assert.Equal(EstadoEnvio.Incorrecto, again.Value.EstadoGlobalEnvio);
+                Assert.Equal("3000", records[0].CloudErrorCode);
+            }
+            finally
+            {
+                Environment.SetEnvironmentVariable("VELLALIO_VERIFACTU_URL", null);
+            }
+        }
+    }
+}
