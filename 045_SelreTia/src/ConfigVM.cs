@@ -195,13 +195,13 @@ namespace SelreTia
             cm = DataProvider.Instancia().Config;
             maxPantallas = System.Windows.Forms.Screen.AllScreens.Length;
 
-            var estEntre = cm.EstadosConfig.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PendienteDeEntrega);
-            var estPreparando = cm.EstadosConfig.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparandoElPedido);
+            var estEntre = cm.EstadosConfig.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparacionFinalizada);
+            var estPreparando = cm.EstadosConfig.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparacionIniciada);
 
             var defaultEstos = ConfigIO.CrearEstadosPorDefecto();
 
-            EstadoPendienteEntrega = new ClsProxyEstadoVisualConfig(estEntre, defaultEstos.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PendienteDeEntrega).Descripcion, cm.MaxLengthTituloEstados);
-            EstadoPreparando = new ClsProxyEstadoVisualConfig(estPreparando, defaultEstos.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparandoElPedido).Descripcion, cm.MaxLengthTituloEstados);
+            EstadoPendienteEntrega = new ClsProxyEstadoVisualConfig(estEntre, defaultEstos.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparacionFinalizada).Descripcion, cm.MaxLengthTituloEstados);
+            EstadoPreparando = new ClsProxyEstadoVisualConfig(estPreparando, defaultEstos.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparacionIniciada).Descripcion, cm.MaxLengthTituloEstados);
 
             EstadoPendienteEntrega.TamanyoItem= cm.AnchoItem;
             EstadoPreparando.TamanyoItem = cm.AnchoItem;

@@ -9,7 +9,7 @@ using System.Windows.Media;
 using LantaZa;
 using LantaZa.WebLink_Enums;
 using CapaDatosRestEntrega;
-using VisorEstadoComandaDatos;
+using VisorEntregaDatos;
 using System.Collections.ObjectModel;
 using System.Windows.Input;
 
@@ -155,7 +155,7 @@ namespace SelreTia
                 if( (lengthMsgNuevo>0 && lengthMsgAnterior==0) ||
                     (lengthMsgNuevo==0 && lengthMsgAnterior>0))
                 {
-                    NotifyPropertyChanged("errorVisibility");
+                    NotifyPropertyChanged("ErrorVisibility");
                 }
 
                 if(msgError != value)
@@ -274,7 +274,7 @@ namespace SelreTia
                 ()=>true);
 
             CmdClearEstados = new CommandHandler(
-                () => { DataProvider.Instancia().ResetEstados(new List<EstadoEntrega_Comandos_InOut.wsInOutEstadoVisualEntrega>()); },
+                () => { DataProvider.Instancia().ResetEstados(new List<LantaZa.EstadoEntrega_Comandos_InOut.wsInOutEstadoVisualEntrega>()); },
                 () => true);
 
             // Iniciar proceso de carga de datos para el visor de cocina
@@ -412,7 +412,7 @@ namespace SelreTia
 
             var estadopendienteentrega = estadosconfig.Find(x => (int)x.IdEstadoEnum==500);
 
-            var estadopreparando = estadosconfig.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.Preparando);
+            var estadopreparando = estadosconfig.Find(x => x.IdEstadoEnum == EnumEstadoEntrega.PreparacionIniciada);
 
             EstadoPendienteEntrega = new ClsProxyEstadoVisualConfig(estadopendienteentrega, "", 0);
             EstadoPreparando = new ClsProxyEstadoVisualConfig(estadopreparando, "", 0);

@@ -1,7 +1,7 @@
 using System;
 using System.Windows;
 
-using VisorEstadoComandaDatos;
+using VisorEntregaDatos;
 
 namespace SelreTia
 {
