@@ -1,10 +1,7 @@
 using System;
-using System.Collections.Generic;
 using System.Net;
 using CapaDatosRestEntrega;
-using LantaZa.EstadoEntrega_Comandos_InOut;
 using LantaZa.WebLink_Enums;
-using Newtonsoft.Json;
 using VisorEntregaDatos;
 using Xunit;
 
@@ -16,15 +13,6 @@ namespace Backend.Tests
     // CapaUtil.ClienteRESTMonitorDeEntrega posts to, touches no WPF type and is tested on loopback.
     public class SelreTiaTests
     {
-        static string Post(string comando, object datos)
-        {
-            using (var wc = new WebClient { BaseAddress = "http://127.0.0.1:" + RestFull_Server.PUERTO_DEFECTO, Encoding = System.Text.Encoding.UTF8 })
-            {
-                wc.Headers[HttpRequestHeader.ContentType] = "application/json";
-                return wc.UploadString("MonitorEstados/1.0/" + comando, JsonConvert.SerializeObject(datos));
-            }
-        }
-
         [Fact]
         public void ElMonitorGuardaElEstadoQuePublicaUnTerminalYLoMuevePorNumeroDeComanda()
         {
@@ -33,15 +21,38 @@ namespace Backend.Tests
             Assert.Equal("", servidor.Iniciar());
             try
             {
-                Post("Reset", new List<wsInOutEstadoVisualEntrega>());
-                Post("Set", new wsInOutEstadoVisualEntrega(Guid.Empty, 2, 57, EnumEstadoEntrega.PreparacionIniciada));
-                Post("Set", new wsInOutEstadoVisualEntrega(Guid.Empty, 2, 57, EnumEstadoEntrega.PreparacionFinalizada));
+                using (var cliente = new CapaUtil.ClienteRESTMonitorDeEntrega("127.0.0.1", null, "monitor"))
+                {
+                    Assert.True(cliente.ResetEstados(new System.Collections.Generic.List<LantaZa.EstadoEntrega_Comandos_InOut.wsInOutEstadoVisualEntrega>()));
+                    Assert.True(cliente.SetEstado(57, 2, EnumEstadoEntrega.PreparacionIniciada));
+                    Assert.True(cliente.SetEstado(57, 2, EnumEstadoEntrega.PreparacionFinalizada));
 
-                var todos = JsonConvert.DeserializeObject<List<wsInOutEstadoVisualEntrega>>(Post("GetAll", ""));
-                var estado = Assert.Single(todos);
-                Assert.Equal(57m, estado.NumComanda);
-                Assert.Equal(EnumEstadoEntrega.PreparacionFinalizada, estado.Estado);
-                Assert.NotEqual(Guid.Empty, estado.Id);
+                    var estado = Assert.Single(cliente.GetAllEstados());
+                    Assert.Equal(57m, estado.NumComanda);
+                    Assert.Equal(EnumEstadoEntrega.PreparacionFinalizada, estado.Estado);
+                    Assert.Equal(EnumEstadoEntrega.PreparacionFinalizada, cliente.GetEstado(57, 2).Estado);
+                }
+            }
+            finally
+            {
+                servidor.Parar();
+            }
+        }
+
+        [Fact]
+        public void ElMonitorRechazaUnaPeticionSinElTokenDelCliente()
+        {
+            var servidor = new RestFull_Server("Servidor estados comanda", new LogEnNULL());
+            servidor.Configuracion();
+            Assert.Equal("", servidor.Iniciar());
+            try
+            {
+                using (var wc = new WebClient())
+                {
+                    wc.Headers[HttpRequestHeader.ContentType] = "application/json";
+                    var ex = Assert.Throws<WebException>(() => wc.UploadString($"http://127.0.0.1:{RestFull_Server.PUERTO_DEFECTO}/MonitorEstados/1.0/Reset", "[]"));
+                    Assert.Equal(HttpStatusCode.Unauthorized, ((HttpWebResponse)ex.Response).StatusCode);
+                }
             }
             finally
             {

@@ -1,14 +1,18 @@
 // The delivery monitor's data layer: no file of the first commit holds it; written from its
 // callers in SelreTia (EstadosVisualesVM) and from the routes of CapaUtil.ClienteRESTMonitorDeEntrega:
-// JSON posted to http://host:9019/MonitorEstados/1.0/{Get|Set|Del|Reset|GetAll}.
+// JSON posted to http://host:9019/MonitorEstados/1.0/{Get|Set|Del|Reset|GetAll}, each request with
+// the bearer token that client signs.
 using System;
 using System.Collections.Generic;
 using System.IO;
+using System.IdentityModel.Tokens.Jwt;
 using System.Net;
+using System.Security.Claims;
 using System.Text;
 using System.Threading;
 using LantaZa.EstadoEntrega_Comandos_InOut;
 using LantaZa.WebLink_ComandosEncriptados_InOut;
+using Microsoft.IdentityModel.Tokens;
 using Newtonsoft.Json;
 using VisorEntregaDatos;
 
@@ -23,6 +27,7 @@ namespace CapaDatosRestEntrega
 
         readonly string descripcion;
         readonly ILog mLog;
+        readonly IIdentityProvider identidades = new ValidadorTokenMonitor();
         HttpListener listener;
         Thread hilo;
 
@@ -80,6 +85,14 @@ namespace CapaDatosRestEntrega
         {
             try
             {
+                // The client sends "Bearer <token>"; without a valid one nothing is done.
+                var autorizacion = ctx.Request.Headers["Authorization"] ?? "";
+                if (!autorizacion.StartsWith("Bearer ") || identidades.GetUserIdentity(autorizacion.Substring("Bearer ".Length)) == null)
+                {
+                    ctx.Response.StatusCode = 401;
+                    ctx.Response.Close();
+                    return;
+                }
                 string cuerpo;
                 using (var lector = new StreamReader(ctx.Request.InputStream, Encoding.UTF8))
                     cuerpo = lector.ReadToEnd();
@@ -125,6 +138,32 @@ namespace CapaDatosRestEntrega
                     return new xwsOutputStandard();
                 default:
                     return null;
+            }
+        }
+    }
+
+    /// <summary>
+    /// Checks the token CapaUtil.ClienteRESTMonitorDeEntrega signs: HS256 with the key both sides
+    /// hold, issued by "avisos_cocina" for "monitorcocina", and still in date.
+    /// </summary>
+    class ValidadorTokenMonitor : IIdentityProvider
+    {
+        static readonly TokenValidationParameters parametros = new TokenValidationParameters
+        {
+            IssuerSigningKey = new SymmetricSecurityKey(Encoding.UTF8.GetBytes("CLAVE_SECRETA_JWT_MONITOR_ENTREGA_AQUI")),
+            ValidIssuer = "avisos_cocina",
+            ValidAudience = "monitorcocina",
+        };
+
+        public ClaimsPrincipal GetUserIdentity(string jwt)
+        {
+            try
+            {
+                return new JwtSecurityTokenHandler().ValidateToken(jwt, parametros, out _);
+            }
+            catch (Exception)
+            {
+                return null;
             }
         }
     }
