@@ -69,6 +69,24 @@ Partial Public Class OmanTerminal
     Private _stateHandler As StateHandler
 
     ''' <summary>
+    ''' Número del terminal (SNR) en la antena.
+    ''' </summary>
+    Friend ReadOnly Property DeviceNumber As Integer
+        Get
+            Return _deviceNumber
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Deja el terminal desconectado: descarta las peticiones pendientes y suelta el control OCX.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _pendingCommands IsNot Nothing Then _pendingCommands.Clear()
+        _isConnected = False
+        _oman = Nothing
+    End Sub
+
+    ''' <summary>
     ''' Envía las peticiones a mandar al handy.
     ''' </summary>
     ''' <param name="p_obj_Peticion"></param>

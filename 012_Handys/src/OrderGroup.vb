@@ -4,7 +4,7 @@ Public Class OrderGroup
 #Region "MIEMBROS"
 
   Private DescChico As String
-  Private ListaImportes As List(Of OrderItem)
+  Private ListaImportes As List(Of OrderLineEntry)
   ''' <summary>
   ''' This private field is separate from OrderDocument's own private ImporteTotal; neither class
   ''' sees the other's value.

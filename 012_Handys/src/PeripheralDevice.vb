@@ -11,4 +11,14 @@ Partial Public MustInherit Class PeripheralDevice
   Protected MustOverride Sub PararDispositivo()
   Protected MustOverride Sub LiberarRecursosEDT()
 
+  ''' <summary>
+  ''' Para el dispositivo y libera sus recursos, una sola vez.
+  ''' </summary>
+  Public Sub Dispose() Implements IDisposable.Dispose
+    If _disposed Then Return
+    PararDispositivo()
+    LiberarRecursosEDT()
+    _disposed = True
+  End Sub
+
 End Class

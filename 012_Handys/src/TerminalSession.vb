@@ -45,4 +45,22 @@ Partial Public Class TerminalSession
 
 #End Region
 
+#Region "Dispositivo"
+
+    Protected Overrides Function DameIdentificadorDispositivo() As Perifericos.IdenticadorDispositivo
+        Return New Perifericos.IdenticadorDispositivo(_terminal.DeviceNumber, True)
+    End Function
+
+    Protected Overrides Sub PararDispositivo()
+        If _terminal IsNot Nothing Then _terminal.Dispose()
+    End Sub
+
+    Protected Overrides Sub LiberarRecursosEDT()
+        _thread = Nothing
+        PrimaryScreen = Nothing
+        SecondaryScreen = Nothing
+    End Sub
+
+#End Region
+
 End Class

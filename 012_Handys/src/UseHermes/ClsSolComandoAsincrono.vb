@@ -27,5 +27,13 @@ Partial Public Class ClsSolComandoAsincrono
     ''' </summary>
     Private BloqueoA, BloqueoB As Object
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not disposedValue Then
+            If Progreso IsNot Nothing Then Progreso.AsyncWaitHandle.Close()
+            Dispositivo = Nothing
+            disposedValue = True
+        End If
+    End Sub
+
 End Class
 End Namespace

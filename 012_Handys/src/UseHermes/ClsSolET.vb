@@ -150,5 +150,29 @@ Partial Public Class ClsSolET
     Private mRS_ID As Integer
 
     Private mdtclientes As CapaUtil.DsDisenyoCondiciones.CodDescDataTable
+
+    Protected Overrides Function DameIdentificadorDispositivo() As Perifericos.IdenticadorDispositivo
+        Return InfoDispositivo
+    End Function
+
+    Protected Overrides Sub PararDispositivo()
+        Inicializado = False
+        EstadoEnergia = PowerState.Apagado
+    End Sub
+
+    Protected Overrides Sub LiberarRecursosEDT()
+        mImpresora = Nothing
+        mImpresoraDisponible = False
+        ListaRecorsets = Nothing
+        RS_Departamentos = Nothing
+        RS_SubDepartamentos = Nothing
+        RS_Articulos = Nothing
+        RS_FormasPago = Nothing
+        RS_ComentariosPorPerfil = Nothing
+        RS_ComentariosPorPerfilGrupo = Nothing
+        RS_Menus = Nothing
+        Matriz_Sugerencias = Nothing
+        MatrizRS_ArticulosPerfilSuplementos = Nothing
+    End Sub
 End Class
 End Namespace
