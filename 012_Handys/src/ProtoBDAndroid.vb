@@ -10,13 +10,13 @@ Imports LantaZa
 Partial Public Class ProtoBDAndroid
 
     'PERFILES
-    Private _Perfiles As List(Of ProtoPerfil)
+    Private _Perfiles As New List(Of ProtoPerfil)
 
     'ESTILOS
     Private _Estilos As ProtoEstilos
 
     'DISENYOS SALON
-    Private _DisenyosSalon As List(Of ProtoDisenyoSalon)
+    Private _DisenyosSalon As New List(Of ProtoDisenyoSalon)
 
 #Region "Perfiles"
     ''' <summary>

@@ -23,5 +23,5 @@ Public Class ProtoComandaInfoCabecera
     Public Property HayCuponesAsignados As Boolean
 
     <ProtoMember(5, Name:="permisosEnComanda")>
-    Public ReadOnly Property PermisosEnComanda As List(Of PermisosComanda)
+    Public ReadOnly Property PermisosEnComanda As New List(Of PermisosComanda)
 End Class

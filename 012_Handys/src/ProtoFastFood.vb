@@ -24,7 +24,7 @@ Public Class ProtoFastFood
 
 
     <ProtoMember(4, Name:="porciones")>
-    Public ReadOnly Property Porciones As List(Of ProtoFastFoodPorcion)
+    Public ReadOnly Property Porciones As New List(Of ProtoFastFoodPorcion)
 
     ''' <summary>
     ''' Header shared by the product and each of its portions.

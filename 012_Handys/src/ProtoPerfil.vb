@@ -19,10 +19,10 @@ Partial Public Class ProtoBDAndroid
         ''' nesting inside ProtoBDAndroid is not sent; only field numbers and values are.
         ''' </summary>
         Private _Id As Integer
-        Private _Departamentos As List(Of ProtoDepartamento)
-        Private _GruposDeComentarios As List(Of ProtoGrupoDeComentario)
-        Private _GruposDeMenus As List(Of ProtoGrupoDeMenu)
-        Private _PerfilesDeSuplementos As List(Of ProtoPerfildeSuplemento)
+        Private _Departamentos As New List(Of ProtoDepartamento)
+        Private _GruposDeComentarios As New List(Of ProtoGrupoDeComentario)
+        Private _GruposDeMenus As New List(Of ProtoGrupoDeMenu)
+        Private _PerfilesDeSuplementos As New List(Of ProtoPerfildeSuplemento)
 #End Region
 
         ''' <summary>
@@ -203,7 +203,7 @@ Partial Public Class ProtoBDAndroid
 #Region "Declaraciones"
             Private _Id As Integer
             Private _Descripcion As String
-            Private _Suplementos As List(Of ProtoSuplementoArticulo)
+            Private _Suplementos As New List(Of ProtoSuplementoArticulo)
 
 #End Region
             <ProtoMember(1, name:="id", IsRequired:=True)>
@@ -244,7 +244,7 @@ Partial Public Class ProtoBDAndroid
             Private _Id As Integer
             Private _Codigo As Integer
             Private _Descripcion As String
-            Private _ArticulosMenus As List(Of ProtoMenuArticulo)
+            Private _ArticulosMenus As New List(Of ProtoMenuArticulo)
 
 #End Region
             <ProtoMember(1, name:="id", IsRequired:=True)>
@@ -303,7 +303,7 @@ Partial Public Class ProtoBDAndroid
             Private _Id As Integer
             Private _Perfil As Integer
             Private _Descripcion As String
-            Private _Comentarios As List(Of ProtoComentario)
+            Private _Comentarios As New List(Of ProtoComentario)
 #End Region
 
             <ProtoMember(1, name:="id", IsRequired:=True)>
@@ -357,7 +357,7 @@ Partial Public Class ProtoBDAndroid
             Private _Descripcion As String
             Private _IdSuperDepartamento As Integer
             Private _HaySubDepartamentos As Boolean
-            Private _Articulos As List(Of ProtoArticulo)
+            Private _Articulos As New List(Of ProtoArticulo)
 #End Region
 
             <ProtoMember(1, name:="id", IsRequired:=True)>

@@ -13,9 +13,9 @@ Public Class ProtoGrupoVisual
     ''' groups.
     ''' </summary>
     <ProtoBuf.ProtoMember(1, IsRequired:=True, Name:="elementoVisualGrupo")> Public Property ElementoVisualGrupo As ProtoElementoVisual
-    <ProtoBuf.ProtoMember(2, Name:="elementosVisuales")> Public ReadOnly Property ElementosVisuales As List(Of ProtoElementoVisual)
+    <ProtoBuf.ProtoMember(2, Name:="elementosVisuales")> Public ReadOnly Property ElementosVisuales As New List(Of ProtoElementoVisual)
     ''' <summary>
     ''' Groups nest in the same type, allowing a tree of any depth.
     ''' </summary>
-    <ProtoBuf.ProtoMember(3, Name:="agrupacionesVisuales")> Public ReadOnly Property AgrupacionesVisuales As List(Of ProtoGrupoVisual)
+    <ProtoBuf.ProtoMember(3, Name:="agrupacionesVisuales")> Public ReadOnly Property AgrupacionesVisuales As New List(Of ProtoGrupoVisual)
 End Class
