@@ -24,7 +24,7 @@ Public Class ProtoComanda
 	''' An empty list writes nothing, so the receiver may get Nothing instead of an empty list.
 	''' </summary>
 	<ProtoMember(4)>
-	Public Property Lineas As List(Of LineaComanda)
+	Public Property Lineas As New List(Of LineaComanda)
 	<ProtoMember(5, Name:="paxPendientesDeAsignar", IsRequired:=True)>
 	Public Property PaxPendientesDeAsignar As Boolean
 

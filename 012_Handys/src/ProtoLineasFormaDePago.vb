@@ -10,7 +10,7 @@ Public Class ProtoLineasFormaDePago
 
 
     <ProtoMember(1, IsRequired:=True, Name:="lineas")>
-    Public Property Lineas As List(Of ProtoLineaPago)
+    Public Property Lineas As New List(Of ProtoLineaPago)
 
 
 End Class

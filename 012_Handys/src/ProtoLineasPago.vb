@@ -27,7 +27,7 @@ Public Class ProtoLineasPago
         Public Property Tipo As ProtoPagos.enumTipoPago
 
         <ProtoMember(6, IsRequired:=True, Name:="permisosImporte")>
-        Public Property PermisosImporte As ProtoPermisos
+        Public Property PermisosImporte As New ProtoPermisos
 
 
         ''' <summary>
@@ -39,7 +39,7 @@ Public Class ProtoLineasPago
     End Class
 
     <ProtoMember(1, IsRequired:=True, Name:="lineas")>
-    Public Property Lineas As List(Of ProtoLineaPago)
+    Public Property Lineas As New List(Of ProtoLineaPago)
 
 
 End Class

@@ -62,12 +62,12 @@ Public Class ProtoPagos
     End Enum
 
     <ProtoMember(1, IsRequired:=True, Name:="infoCabecera")>
-    Public Property InfoCabecera As ProtoPagosCabecera
+    Public Property InfoCabecera As New ProtoPagosCabecera
 
     <ProtoMember(2, Name:="formasDePago")>
-    Public ReadOnly Property FormasDePago As ProtoLineasFormaDePago
+    Public ReadOnly Property FormasDePago As New ProtoLineasFormaDePago
 
     <ProtoMember(3, Name:="pagos")>
-    Public ReadOnly Property Pagos As ProtoLineasPago
+    Public ReadOnly Property Pagos As New ProtoLineasPago
 
 End Class
