@@ -3,7 +3,7 @@ Imports CapaDatos
 Imports CapaUtil
 Imports Perifericos
 
-Public Class PaymentCommandHandler
+Partial Public Class PaymentCommandHandler
     Inherits CommandHandlerBase
 
 #Region "Pagos"

@@ -9,7 +9,7 @@ Imports enumTiposDesgloseComandas = CapaUtil.ModTiposTpv.TiposDesgloseComandas
 ''' Runs handheld commands against the open order of the till, and answers with flags, texts or
 ''' serialized data.
 ''' </summary>
-Public Class TpvCommandHandler
+Partial Public Class TpvCommandHandler
     Inherits CommandHandlerBase
 
     ''' <summary>
