@@ -8,6 +8,7 @@ Public Class ToolStripRENVEREL
 	
     Public Enum EnumPaletaColores
         CabeceraMto
+        PorDefecto
     End Enum
 	
 	Private _PaletaColores As EnumPaletaColores = EnumPaletaColores.CabeceraMto
