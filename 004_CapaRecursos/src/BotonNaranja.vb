@@ -111,6 +111,7 @@ Public Class BotonNaranja : Inherits UserControl
         Pasar
         mas
         menos
+        VistaPrevia
     End Enum
     Private xIcono As IconoBoton = IconoBoton.SinIcono     ' ICONO DEL BOTON
 

@@ -22,6 +22,8 @@ Public Class TellaNoBotonSinFoco
         Cancelar = 2
         Salir = 3
         Ayuda = 4
+        Imprimir = CapaRecursos.BotonNaranja.IconoBoton.Imprimir
+        VistaPrevia = CapaRecursos.BotonNaranja.IconoBoton.VistaPrevia
     End Enum
 
     Sub New()
