@@ -9,6 +9,9 @@ Public Class ToolStripRENVEREL
     Public Enum EnumPaletaColores
         CabeceraMto
         PorDefecto
+        Verde
+        Azul
+        Black
     End Enum
 	
 	Private _PaletaColores As EnumPaletaColores = EnumPaletaColores.CabeceraMto
