@@ -721,7 +721,7 @@ Partial Class LabelConfigurationForm
         Me.PositionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PositionXCaption, Me.PosXLabel, Me.PosYLabel})
         Me.PositionToolStrip.Location = New System.Drawing.Point(3, 0)
         Me.PositionToolStrip.Name = "ToolStripPosicion"
-        Me.PositionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Verde
+        Me.PositionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Verde
         Me.PositionToolStrip.Size = New System.Drawing.Size(159, 25)
         Me.PositionToolStrip.TabIndex = 2
         Me.PositionToolStrip.Text = "ToolStrip4"
@@ -777,7 +777,7 @@ Partial Class LabelConfigurationForm
         Me.InsertToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.InsertTitleLabel, Me.ToolStripSeparator2, Me.InsertTextButton, Me.InsertAssociatedFieldButton, Me.InsertVerticalLineButton, Me.InsertHorizontalLineButton, Me.InsertRectangleButton, Me.InsertImageButton, Me.InsertBarcodeButton})
         Me.InsertToolStrip.Location = New System.Drawing.Point(0, 3)
         Me.InsertToolStrip.Name = "ToolStripInsertar"
-        Me.InsertToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Verde
+        Me.InsertToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Verde
         Me.InsertToolStrip.Size = New System.Drawing.Size(98, 287)
         Me.InsertToolStrip.TabIndex = 1
         Me.InsertToolStrip.Text = "Texto"
@@ -925,7 +925,7 @@ Partial Class LabelConfigurationForm
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 680)
         Me.BottomToolStrip.Name = "ToolStrip1"
         Me.BottomToolStrip.Padding = New System.Windows.Forms.Padding(0, 0, 2, 0)
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Verde
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Verde
         Me.BottomToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.BottomToolStrip.TabIndex = 31
         Me.BottomToolStrip.Text = "ToolStrip1"

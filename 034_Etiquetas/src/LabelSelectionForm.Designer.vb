@@ -132,7 +132,7 @@ Partial Class LabelSelectionForm
         Me.OptionsToolStrip.Location = New System.Drawing.Point(0, 0)
         Me.OptionsToolStrip.Name = "ToolStripOpciones"
         Me.OptionsToolStrip.Padding = New System.Windows.Forms.Padding(0)
-        Me.OptionsToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Black
+        Me.OptionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Black
         Me.OptionsToolStrip.Size = New System.Drawing.Size(918, 48)
         Me.OptionsToolStrip.TabIndex = 2
         Me.OptionsToolStrip.Text = "Salir"

@@ -152,7 +152,7 @@ Partial Class ModelSelectionForm
     Me.OptionsToolStrip.Location = New System.Drawing.Point(0, 5)
     Me.OptionsToolStrip.Margin = New System.Windows.Forms.Padding(0, 5, 0, 0)
     Me.OptionsToolStrip.Name = "ToolStripOpciones"
-    Me.OptionsToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Azul
+    Me.OptionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Azul
     Me.OptionsToolStrip.Size = New System.Drawing.Size(930, 55)
     Me.OptionsToolStrip.TabIndex = 2
     Me.OptionsToolStrip.Text = "Salir"
