@@ -21,8 +21,8 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=dbserver.example\SQLEXPRESS;Initial Catalog=TpvNET;Persist Security Info=T"& _ 
-            "rue;User ID=app_user;Password=<password>;Pooling=False")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,1433;Initial Catalog=TpvNet;Persist Security Info=T"& _ 
+            "rue;User ID=usuario;Password=<password>;Pooling=False")>  _
         Public ReadOnly Property EtiquetasConnectionString() As String
             Get
                 Return CType(Me("EtiquetasConnectionString"),String)
