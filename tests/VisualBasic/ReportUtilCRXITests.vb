@@ -84,6 +84,34 @@ Public Class ReportUtilCRXITests
     End Sub
 
     <Fact>
+    Public Sub ElListadoSeVeEnSuVistaPrevia()
+        Dim carpeta As String = NuevaCarpeta()
+        Dim l As ListadoDePrueba = Listado(carpeta, 2)
+        Dim informe As ReportDocument = Nothing
+        Dim ticks As Integer = 0
+        ' The preview is modal: a timer reads it once it is up and closes it (bounded wait).
+        Using t As New System.Windows.Forms.Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   ticks += 1
+                                   Dim f As zFormImprimirListadosCrystal = System.Windows.Forms.Application.OpenForms.OfType(Of zFormImprimirListadosCrystal)().FirstOrDefault()
+                                   If f IsNot Nothing AndAlso f.Visible Then
+                                       Dim visor As CrystalReportViewer = CType(f.Controls.Find("VisorCr", True).Single(), CrystalReportViewer)
+                                       informe = CType(visor.ReportSource, ReportDocument)
+                                       Assert.EndsWith("CrVentas.rpt", informe.FileName)
+                                       f.Close()
+                                   ElseIf ticks > 100 AndAlso f IsNot Nothing Then
+                                       f.Close()
+                                   End If
+                               End Sub
+            t.Start()
+            l.Visualizar(False)
+            t.Stop()
+        End Using
+        Assert.NotNull(informe)
+        Directory.Delete(carpeta, True)
+    End Sub
+
+    <Fact>
     Public Sub ElPdfPorPaginasDaUnFicheroPorPaginaConLosNombresDados()
         Dim carpeta As String = NuevaCarpeta()
         ' 100 rows with the parameter and the subreport make two pages.
