@@ -118,6 +118,7 @@ Public Class BotonNaranja : Inherits UserControl
         menos
         Ocultar
         Refrescar
+        VistaPrevia
     End Enum
     Private xIcono As IconoBoton = IconoBoton.SinIcono     ' ICONO DEL BOTON
 
