@@ -49,6 +49,8 @@ namespace Infragistics.Win
         public Alpha ForegroundAlpha { get; set; }
         public int AlphaLevel { get; set; }
         public void ResetAlphaLevel() { AlphaLevel = 0; }
+        public void ResetBackColor() { BackColor = Color.Empty; }
+        public void ResetForeColor() { ForeColor = Color.Empty; }
         public Color BorderColor3DBase { get; set; }
         public TextTrimming TextTrimming { get; set; }
         public Image ImageBackground { get; set; }

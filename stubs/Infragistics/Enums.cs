@@ -75,7 +75,7 @@ namespace Infragistics.Win.UltraWinGrid
     public enum ColScrollAction { PageLeft, PageRight }
     public enum RowScrollAction { Bottom, First, Last, LastRow, LastRowInGrid, LineDown, LineUp, PageDown, PageUp, Top }
     public enum RowSelectorHeaderStyle { ColumnChooserButton, None, SeparateElement }
-    public enum RowSizing { AutoFixed, Fixed, Free }
+    public enum RowSizing { AutoFixed, Fixed, Free, AutoFree }
     public enum RowSizingArea { RowSelectorsOnly }
     public enum ScrollBounds { ScrollToFill, ScrollToLastItem }
     public enum ScrollStyle { Deferred, Immediate }

@@ -13,6 +13,24 @@ namespace Infragistics.Win
         public Rectangle Rect { get; set; }
         public Rectangle RectInsideBorders => Rectangle.Inflate(Rect, -1, -1);
 
+        /// <summary>The object this element shows (a grid cell, row...), if it is of the given type.</summary>
+        public object Context { get; set; }
+        public object GetContext(Type type)
+        {
+            return Context != null && type.IsInstanceOfType(Context) ? Context : null;
+        }
+
+        public virtual UIElement ElementFromPoint(Point point)
+        {
+            if (!Rect.Contains(point)) return null;
+            foreach (var c in ChildElements)
+            {
+                var e = c.ElementFromPoint(point);
+                if (e != null) return e;
+            }
+            return this;
+        }
+
         public UIElement GetDescendant(Type type)
         {
             foreach (var c in ChildElements)

@@ -204,6 +204,18 @@ namespace Infragistics.Win.UltraWinGrid
         internal TextBoxBase EditingTextBox { get { return view.EditingControl as TextBoxBase; } }
         internal UltraGridRow ViewRow(int index) { return index >= 0 && index < shown.Count ? shown[index] : null; }
         internal int ViewIndexOf(UltraGridRow row) { return row == null ? -1 : shown.IndexOf(row); }
+        /// <summary>The cell shown at a point of the grid, if any.</summary>
+        internal UltraGridCell CellAt(System.Drawing.Point point)
+        {
+            var hit = view.HitTest(point.X, point.Y);
+            return ViewCell(hit.RowIndex, hit.ColumnIndex);
+        }
+
+        /// <summary>Stops and restarts the grid's painting around a batch of changes.</summary>
+        public void BeginUpdate() { view.SuspendLayout(); SuspendLayout(); }
+        public void EndUpdate() { ResumeLayout(); view.ResumeLayout(); view.Invalidate(); }
+        public bool SupportThemes { get; set; }
+
         private UltraGridCell ViewCell(int row, int column)
         {
             UltraGridRow r = ViewRow(row);
@@ -512,6 +524,18 @@ namespace Infragistics.Win.UltraWinGrid
         public string TextCenter { get; set; }
         public UIElementBorderStyle BorderStyle { get; set; }
         public System.Drawing.Printing.Margins Margins { get; } = new System.Drawing.Printing.Margins(0, 0, 0, 0);
+    }
+    /// <summary>A grid's element: the element under a point carries the grid cell shown there.</summary>
+    public class GridUIElement : Infragistics.Win.UIElement
+    {
+        private readonly UltraGrid grid;
+        internal GridUIElement(UltraGrid grid) { this.grid = grid; if (grid != null) Rect = grid.ClientRectangle; }
+        public override Infragistics.Win.UIElement ElementFromPoint(System.Drawing.Point point)
+        {
+            if (grid == null || !Rect.Contains(point)) return null;
+            var cell = grid.CellAt(point);
+            return cell == null ? (Infragistics.Win.UIElement)this : new Infragistics.Win.UIElement { Rect = Rect, Context = cell };
+        }
     }
 }
 

@@ -287,6 +287,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
         public int Count { get { return List.Count; } }
+        public UltraGridChildBand[] All { get { return List.ToArray(); } }
         public UltraGridChildBand this[int index] { get { return List[index]; } }
         public UltraGridChildBand this[string key] { get { return List.Find(c => string.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase)); } }
         public UltraGridChildBand this[UltraGridBand band] { get { return List.Find(c => c.Band == band); } }
