@@ -335,6 +335,7 @@ Partial Public Class zClsAplicacion
     Public Enum TipoDispositivo
         Completo
         Handy
+        NoDispositivo
     End Enum
 
 End Class

@@ -25,6 +25,16 @@ Partial Public Class zClsAplicacion
             Public Sub New()
             End Sub
 
+            ''' <summary>
+            ''' A connection by type, description, server and database (040, 058).
+            ''' </summary>
+            Public Sub New(tipo As EnumTipoConexionDatos, descripcion As String, maquina As String, baseDatos As String)
+                TipoConexionDatos = tipo
+                DescripcionConexion = descripcion
+                Me.Maquina = maquina
+                BaseDatosConexion = baseDatos
+            End Sub
+
             Public Sub New(c As ConexionSQL)
                 Maquina = c.Maquina
                 PuertoConexion = c.PuertoConexion

@@ -1,8 +1,9 @@
 Namespace CompartidoTPV_Y_MonitorCocina
 
     ''' <summary>
-    ''' The point-of-sale and kitchen monitor share these numbers, so never renumber; 2, 5, 9
-    ''' unused.
+    ''' The point-of-sale and kitchen monitor share these numbers, so never renumber. The kitchen
+    ''' monitor (058) names some states otherwise (SinEstado, Pasado, SalidaPlatos/Impreso,
+    ''' EnviadoAviso/Avisado, AvisoInvalidaCabecera) and uses states of its own (2, 5, 9, 12, 13, -1).
     ''' </summary>
     Public Enum EstadosLineaComandaMonitorCocina
         LineaNueva = 0
@@ -14,5 +15,18 @@ Namespace CompartidoTPV_Y_MonitorCocina
         PostPasada = 8
         Anulada = 10
         Traspasado = 11
+        SinEstado = LineaNueva
+        PendienteDeCantada = 2
+        Pasado = Pasada
+        SalidaPlatos = Imprimida
+        Impreso = Imprimida
+        Varios1Quitado = 5
+        EnviadoAviso = Avisada
+        Avisado = Avisada
+        AvisoInvalidaCabecera = AvisoFallido
+        Bloqueado = 9
+        Desbloqueado = 12
+        SuperaSLA = 13
+        Desconocido = -1
     End Enum
 End Namespace
