@@ -77,7 +77,7 @@ Public Class ClsBorradorTablas
                 AddLogBorradoTabla(TB.NombreTabla, Where)
                 tadest.TimeOut = 1800
                 If tadest.Borrar(TB.NombreTabla, Where, "") = False Then
-                    zInterCU.MessageBoxOk("ERROR AL BORRAR LA TABLA: " & TB.NombreTabla & vbCrLf & "(" & tadest.ErrorDescripcion & ")", zMsgBox.EstiloBasico.MsgInformacion, 0, False)
+                    zInterCU.MessageBoxOk("ERROR AL BORRAR LA TABLA: " & TB.NombreTabla & vbCrLf & "(" & tadest.ErrorDescripcion & ")", MessageBoxIcon.Information, zMsgBox.EstiloBasico.Medio, 0, False)
                     Return False
                 End If
             End If
@@ -87,7 +87,7 @@ Public Class ClsBorradorTablas
             AddLogBorradoTabla(TB.NombreTabla, Where)
             Ta.TimeOut = 1800
             If Ta.Borrar(TB.NombreTabla, Where, "") = False Then
-                zInterCU.MessageBoxOk("ERROR AL BORRAR LA TABLA: " & TB.NombreTabla & vbCrLf & "(" & Ta.ErrorDescripcion & ")", zMsgBox.EstiloBasico.MsgInformacion, 0, False)
+                zInterCU.MessageBoxOk("ERROR AL BORRAR LA TABLA: " & TB.NombreTabla & vbCrLf & "(" & Ta.ErrorDescripcion & ")", MessageBoxIcon.Information, zMsgBox.EstiloBasico.Medio, 0, False)
                 Return False
             End If
         End If
@@ -252,11 +252,11 @@ Public Class ClsBorradorTablas
                 ' BulkCopy reports errors through ErrorDescripcion, so it is checked as well as
                 ' exceptions.
                 If Ta.ErrorDescripcion <> "" Then
-                    zInterCU.MessageBoxOk("ERROR AL TRASPASAR LA TABLA: " & TB.NombreTabla & vbCrLf & "(" & Ta.ErrorDescripcion & ")", zMsgBox.EstiloBasico.MsgInformacion, 0, False)
+                    zInterCU.MessageBoxOk("ERROR AL TRASPASAR LA TABLA: " & TB.NombreTabla & vbCrLf & "(" & Ta.ErrorDescripcion & ")", MessageBoxIcon.Information, zMsgBox.EstiloBasico.Medio, 0, False)
                     Return False
                 End If
             Catch ex As Exception
-                zInterCU.MessageBoxOk("ERROR AL TRASPASAR LA TABLA: " & TB.NombreTabla & vbCrLf & "(" & Ta.ErrorDescripcion & ")", zMsgBox.EstiloBasico.MsgInformacion, 0, False)
+                zInterCU.MessageBoxOk("ERROR AL TRASPASAR LA TABLA: " & TB.NombreTabla & vbCrLf & "(" & Ta.ErrorDescripcion & ")", MessageBoxIcon.Information, zMsgBox.EstiloBasico.Medio, 0, False)
                 Return False
             End Try
         End If

@@ -59,7 +59,7 @@ Partial Public Class ClsCocina
 
         ' Only the first header for the printer decides: a Ccc send becomes alerts and no
         ' lines change.
-        If Convert.ToInt32(dr.Tipo_Envio) = zClsImpresion.TiposEnvioCocina.Ccc Then
+        If Convert.ToInt32(dr.Tipo_Envio) = zClsImpresion.TiposEnvioCocina.Reclamacion Then
             AvisoConComandaActiva(datos.Cocina_Lineas.Select($"Id = {dr.Id}"), Convert.ToInt32(dr.Tipo), Convert.ToInt32(dr.Terminal), Convert.ToInt32(dr.Num_Comanda_Cocina), Convert.ToInt32(dr.Empleado_Envio), dr.Nombre_Empleado_Envio, Convert.ToInt32(dr.Numero_Referencia), Convert.ToInt32(dr.Salon_Barra), dr.Nombre_Salon)
             Return -1
         End If
@@ -71,7 +71,7 @@ Partial Public Class ClsCocina
         If drComanda Is Nothing Then
             ' For an order not yet on the monitor, only Actualizar headers are processed. drs
             ' is narrowed here and the loop below uses it.
-            drs = datos.Cocina_Cabecera.Select($"Impresora = '{NumImpresora}' and Tipo_Envio = {CInt(zClsImpresion.TiposEnvioCocina.Actualizar)}")
+            drs = datos.Cocina_Cabecera.Select($"Impresora = '{NumImpresora}' and Tipo_Envio = {CInt(zClsImpresion.TiposEnvioCocina.Normal)}")
             If drs.Length < 1 Then
                 Return -1
             End If
@@ -159,7 +159,7 @@ Partial Public Class ClsCocina
 
     Private Sub ActualizarLineaComanda(Terminal As Decimal, NumComanda As Decimal, drActualizacion As DsCocina.Cocina_LineasRow, TipoEnvio As zClsImpresion.TiposEnvioCocina, Datos As DsCocina)
         Select Case TipoEnvio
-            Case zClsImpresion.TiposEnvioCocina.Primera
+            Case zClsImpresion.TiposEnvioCocina.Anulacion
                 ' Primera acts on the newest version only (NumCambio DESC, then Exit For). A
                 ' line with no version on the monitor is ignored, and so is a unit change for
                 ' it.
@@ -285,7 +285,7 @@ Partial Public Class ClsCocina
                     Exit For
                 Next
 
-            Case zClsImpresion.TiposEnvioCocina.Actualizar
+            Case zClsImpresion.TiposEnvioCocina.Normal
                 If drActualizacion.EsCambioDeUnidades Then
                     ' Necesitamos registrar un cambio con el que quede el estado anterior
                     ActualizarLineaComanda(Terminal, NumComanda, drActualizacion, zClsImpresion.TiposEnvioCocina.Cambio, Datos)
@@ -338,7 +338,7 @@ Partial Public Class ClsCocina
     ''' </summary>
     Private Sub ActualizarLineasMenu(Terminal As Decimal, NumComanda As Decimal, drActualizacion As DsCocina.Cocina_MenuRow, tipoenvio As zClsImpresion.TiposEnvioCocina, Datos As DsCocina)
         Select Case tipoenvio
-            Case zClsImpresion.TiposEnvioCocina.Primera
+            Case zClsImpresion.TiposEnvioCocina.Anulacion
 
                 ' Unlike plain lines, Primera here requires IdLinea > 0.
                 For Each dr As DsMonitorCocina.ComandasLineasRow In mDsMonitor.ComandasLineas.Select(String.Format("Terminal ={0} AND Num_Comanda ={1} AND Linea = {2} AND LineaMenu = {3} AND IdLinea > 0", Terminal, NumComanda, drActualizacion.Linea_Cocina, drActualizacion.Linea), "NumCambio DESC")
@@ -414,7 +414,7 @@ Partial Public Class ClsCocina
                     Exit For
                 Next
 
-            Case zClsImpresion.TiposEnvioCocina.Actualizar
+            Case zClsImpresion.TiposEnvioCocina.Normal
                 If drActualizacion.EsCambioDeUnidades Then
                     ActualizarLineasMenu(Terminal, NumComanda, drActualizacion, zClsImpresion.TiposEnvioCocina.Cambio, Datos)
                     Return

@@ -5,7 +5,7 @@ Imports CapaDatosCocina.DsMonitorCocina
 Imports ClienteRESTCocina
 Imports CapaUtil
 
-Public Class ClsMonitorCocina
+Partial Public Class ClsMonitorCocina
 
     Private WithEvents mComunicacionCocina As ClsCocina
     ReadOnly mDsMonitorCocina As DsMonitorCocina

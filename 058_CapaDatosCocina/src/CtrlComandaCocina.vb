@@ -6,7 +6,7 @@ Imports Infragistics.Win
 ''' Representa el grid de una comanda compuesta por sus niveles y sus líneas dentro de cada nivel
 ''' </summary>
 ''' <remarks></remarks>
-Public Class CtrlComandaCocina
+Partial Public Class CtrlComandaCocina
 #Region " CONSTANTES PARA ALTURA DE LINEAS "
     ''' <summary>
     ''' ALTURA_LINEA_FIJA_GRANDE is also used as the pixel width of the Unidades column.

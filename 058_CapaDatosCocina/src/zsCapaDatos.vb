@@ -24,7 +24,7 @@ Public Class zsCapaDatos
         End If
 
         ' Connects by SQL to the local server "." using the database name from CadenaNombreBD.
-        Dim ConexionDatos As New CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL(CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQL, "ConexCocina", ".", CapaUtil.zClsAplicacion.Sql.CadenaNombreBD)
+        Dim ConexionDatos As New CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL(CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQLBrowser, "ConexCocina", ".", CapaUtil.zClsAplicacion.Sql.CadenaNombreBD)
         Dim Conex As New CapaUtil.zClsAplicacion.ConexBdp(ConexionDatos)
         Conex.DescativarWCF()
 
