@@ -30,7 +30,7 @@ namespace ClienteWCFMonitores
 
         private DataRow[] DameConexionesActivas()
         {
-            return mDtConexiones.Select(string.Format("TipoConexion = {0} AND Activa = true", (int)DsConfigCocina.ConexionesRow.TiposConexion.Toldo));
+            return mDtConexiones.Select(string.Format("TipoConexion = {0} AND Activa = true", (int)ClsMonitorCocina.TipoConexion.WCFComunicacionEstado));
         }
 
 
