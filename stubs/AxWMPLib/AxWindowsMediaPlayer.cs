@@ -22,6 +22,9 @@ namespace AxWMPLib
 
         public WMPLib.IWMPControls Ctlcontrols { get { return controls; } }
 
+        /// <summary>The player's settings (volume), kept for the callers to read back.</summary>
+        public WMPLib.IWMPSettings settings { get; } = new WMPLib.IWMPSettings();
+
         public void BeginInit() { }
         public void EndInit() { }
     }
@@ -38,5 +41,11 @@ namespace WMPLib
         public void play() { }
         public void pause() { }
         public void stop() { }
+    }
+
+    /// <summary>Stand-in for the player's settings: the volume (0-100) its callers set.</summary>
+    public class IWMPSettings
+    {
+        public int volume { get; set; } = 50;
     }
 }
