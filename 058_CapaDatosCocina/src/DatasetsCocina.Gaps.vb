@@ -6350,19 +6350,19 @@ Partial Public Class DsMonitorCocina
     Partial Public Class AvisoDeComandaDataTable
         Inherits Global.System.Data.TypedTableBase(Of AvisoDeComandaRow)
 
-        Private columnIdAviso As Global.System.Data.DataColumn
+        Private columnid As Global.System.Data.DataColumn
 
         Private columnTerminal As Global.System.Data.DataColumn
 
         Private columnNumComanda As Global.System.Data.DataColumn
 
-        Private columnCodSalon As Global.System.Data.DataColumn
+        Private columnSalon_Barra As Global.System.Data.DataColumn
 
-        Private columnNumMesaTaburete As Global.System.Data.DataColumn
+        Private columnNumeroReferencia As Global.System.Data.DataColumn
 
         Private columnTipo As Global.System.Data.DataColumn
 
-        Private columnStringTipo As Global.System.Data.DataColumn
+        Private columnDescripcionTipo As Global.System.Data.DataColumn
 
         Private columnNombreSalon As Global.System.Data.DataColumn
 
@@ -6370,7 +6370,7 @@ Partial Public Class DsMonitorCocina
 
         Private columnNombreEmpleado As Global.System.Data.DataColumn
 
-        Private columnFecha As Global.System.Data.DataColumn
+        Private columnHoraAlta As Global.System.Data.DataColumn
 
         Private columnMensaje As Global.System.Data.DataColumn
 
@@ -6405,9 +6405,9 @@ Partial Public Class DsMonitorCocina
             Me.InitVars
         End Sub
 
-        Public ReadOnly Property IdAvisoColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnIdAviso
+                Return Me.columnid
             End Get
         End Property
 
@@ -6423,15 +6423,15 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property CodSalonColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property Salon_BarraColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnCodSalon
+                Return Me.columnSalon_Barra
             End Get
         End Property
 
-        Public ReadOnly Property NumMesaTabureteColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property NumeroReferenciaColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnNumMesaTaburete
+                Return Me.columnNumeroReferencia
             End Get
         End Property
 
@@ -6441,9 +6441,9 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property StringTipoColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property DescripcionTipoColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnStringTipo
+                Return Me.columnDescripcionTipo
             End Get
         End Property
 
@@ -6465,9 +6465,9 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property HoraAltaColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnFecha
+                Return Me.columnHoraAlta
             End Get
         End Property
 
@@ -6508,16 +6508,16 @@ Partial Public Class DsMonitorCocina
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddAvisoDeComandaRow(ByVal Terminal As Decimal, ByVal NumComanda As Decimal, ByVal CodSalon As Decimal, ByVal NumMesaTaburete As Integer, ByVal Tipo As Integer, ByVal StringTipo As String, ByVal NombreSalon As String, ByVal CodEmpleado As Integer, ByVal NombreEmpleado As String, ByVal Fecha As Date, ByVal Mensaje As String, ByVal Leido As Boolean) As AvisoDeComandaRow
+        Public Overloads Function AddAvisoDeComandaRow(ByVal Terminal As Decimal, ByVal NumComanda As Decimal, ByVal Salon_Barra As Decimal, ByVal NumeroReferencia As Integer, ByVal Tipo As Integer, ByVal DescripcionTipo As String, ByVal NombreSalon As String, ByVal CodEmpleado As Integer, ByVal NombreEmpleado As String, ByVal HoraAlta As Date, ByVal Mensaje As String, ByVal Leido As Boolean) As AvisoDeComandaRow
             Dim rowAvisoDeComandaRow As AvisoDeComandaRow = CType(Me.NewRow,AvisoDeComandaRow)
-            Dim columnValuesArray() As Object = New Object() {Nothing, Terminal, NumComanda, CodSalon, NumMesaTaburete, Tipo, StringTipo, NombreSalon, CodEmpleado, NombreEmpleado, Fecha, Mensaje, Leido}
+            Dim columnValuesArray() As Object = New Object() {Nothing, Terminal, NumComanda, Salon_Barra, NumeroReferencia, Tipo, DescripcionTipo, NombreSalon, CodEmpleado, NombreEmpleado, HoraAlta, Mensaje, Leido}
             rowAvisoDeComandaRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowAvisoDeComandaRow)
             Return rowAvisoDeComandaRow
         End Function
 
-        Public Function FindByIdAviso(ByVal IdAviso As Integer) As AvisoDeComandaRow
-            Return CType(Me.Rows.Find(New Object() {IdAviso}),AvisoDeComandaRow)
+        Public Function FindByid(ByVal id As Integer) As AvisoDeComandaRow
+            Return CType(Me.Rows.Find(New Object() {id}),AvisoDeComandaRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -6531,63 +6531,63 @@ Partial Public Class DsMonitorCocina
         End Function
 
         Friend Sub InitVars()
-            Me.columnIdAviso = MyBase.Columns("IdAviso")
+            Me.columnid = MyBase.Columns("id")
             Me.columnTerminal = MyBase.Columns("Terminal")
             Me.columnNumComanda = MyBase.Columns("NumComanda")
-            Me.columnCodSalon = MyBase.Columns("CodSalon")
-            Me.columnNumMesaTaburete = MyBase.Columns("NumMesaTaburete")
+            Me.columnSalon_Barra = MyBase.Columns("Salon_Barra")
+            Me.columnNumeroReferencia = MyBase.Columns("NumeroReferencia")
             Me.columnTipo = MyBase.Columns("Tipo")
-            Me.columnStringTipo = MyBase.Columns("StringTipo")
+            Me.columnDescripcionTipo = MyBase.Columns("DescripcionTipo")
             Me.columnNombreSalon = MyBase.Columns("NombreSalon")
             Me.columnCodEmpleado = MyBase.Columns("CodEmpleado")
             Me.columnNombreEmpleado = MyBase.Columns("NombreEmpleado")
-            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnHoraAlta = MyBase.Columns("HoraAlta")
             Me.columnMensaje = MyBase.Columns("Mensaje")
             Me.columnLeido = MyBase.Columns("Leido")
         End Sub
 
         Private Sub InitClass()
-            Me.columnIdAviso = New Global.System.Data.DataColumn("IdAviso", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIdAviso)
+            Me.columnid = New Global.System.Data.DataColumn("id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid)
             Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerminal)
             Me.columnNumComanda = New Global.System.Data.DataColumn("NumComanda", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumComanda)
-            Me.columnCodSalon = New Global.System.Data.DataColumn("CodSalon", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCodSalon)
-            Me.columnNumMesaTaburete = New Global.System.Data.DataColumn("NumMesaTaburete", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumMesaTaburete)
+            Me.columnSalon_Barra = New Global.System.Data.DataColumn("Salon_Barra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSalon_Barra)
+            Me.columnNumeroReferencia = New Global.System.Data.DataColumn("NumeroReferencia", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumeroReferencia)
             Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo)
-            Me.columnStringTipo = New Global.System.Data.DataColumn("StringTipo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnStringTipo)
+            Me.columnDescripcionTipo = New Global.System.Data.DataColumn("DescripcionTipo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcionTipo)
             Me.columnNombreSalon = New Global.System.Data.DataColumn("NombreSalon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNombreSalon)
             Me.columnCodEmpleado = New Global.System.Data.DataColumn("CodEmpleado", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodEmpleado)
             Me.columnNombreEmpleado = New Global.System.Data.DataColumn("NombreEmpleado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNombreEmpleado)
-            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnHoraAlta = New Global.System.Data.DataColumn("HoraAlta", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHoraAlta)
             Me.columnMensaje = New Global.System.Data.DataColumn("Mensaje", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMensaje)
             Me.columnLeido = New Global.System.Data.DataColumn("Leido", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLeido)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdAviso}, True))
-            Me.columnIdAviso.AutoIncrement = True
-            Me.columnIdAviso.AutoIncrementSeed = 1
-            Me.columnIdAviso.AutoIncrementStep = 1
-            Me.columnIdAviso.AllowDBNull = False
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid}, True))
+            Me.columnid.AutoIncrement = True
+            Me.columnid.AutoIncrementSeed = 1
+            Me.columnid.AutoIncrementStep = 1
+            Me.columnid.AllowDBNull = False
             Me.columnTerminal.AllowDBNull = False
             Me.columnNumComanda.AllowDBNull = False
-            Me.columnCodSalon.AllowDBNull = False
-            Me.columnNumMesaTaburete.AllowDBNull = False
+            Me.columnSalon_Barra.AllowDBNull = False
+            Me.columnNumeroReferencia.AllowDBNull = False
             Me.columnTipo.AllowDBNull = False
-            Me.columnStringTipo.AllowDBNull = False
+            Me.columnDescripcionTipo.AllowDBNull = False
             Me.columnNombreSalon.AllowDBNull = False
             Me.columnCodEmpleado.AllowDBNull = False
             Me.columnNombreEmpleado.AllowDBNull = False
-            Me.columnFecha.AllowDBNull = False
+            Me.columnHoraAlta.AllowDBNull = False
             Me.columnMensaje.AllowDBNull = False
             Me.columnLeido.AllowDBNull = False
         End Sub
@@ -8158,12 +8158,12 @@ Partial Public Class DsMonitorCocina
             Me.tableAvisoDeComanda = CType(Me.Table,AvisoDeComandaDataTable)
         End Sub
 
-        Public Property IdAviso() As Integer
+        Public Property id() As Integer
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.IdAvisoColumn),Integer)
+                Return CType(Me(Me.tableAvisoDeComanda.idColumn),Integer)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.IdAvisoColumn) = value
+                Me(Me.tableAvisoDeComanda.idColumn) = value
             End Set
         End Property
 
@@ -8185,21 +8185,21 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Property CodSalon() As Decimal
+        Public Property Salon_Barra() As Decimal
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.CodSalonColumn),Decimal)
+                Return CType(Me(Me.tableAvisoDeComanda.Salon_BarraColumn),Decimal)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.CodSalonColumn) = value
+                Me(Me.tableAvisoDeComanda.Salon_BarraColumn) = value
             End Set
         End Property
 
-        Public Property NumMesaTaburete() As Integer
+        Public Property NumeroReferencia() As Integer
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.NumMesaTabureteColumn),Integer)
+                Return CType(Me(Me.tableAvisoDeComanda.NumeroReferenciaColumn),Integer)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.NumMesaTabureteColumn) = value
+                Me(Me.tableAvisoDeComanda.NumeroReferenciaColumn) = value
             End Set
         End Property
 
@@ -8212,12 +8212,12 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Property StringTipo() As String
+        Public Property DescripcionTipo() As String
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.StringTipoColumn),String)
+                Return CType(Me(Me.tableAvisoDeComanda.DescripcionTipoColumn),String)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.StringTipoColumn) = value
+                Me(Me.tableAvisoDeComanda.DescripcionTipoColumn) = value
             End Set
         End Property
 
@@ -8248,12 +8248,12 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Property Fecha() As Date
+        Public Property HoraAlta() As Date
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.FechaColumn),Date)
+                Return CType(Me(Me.tableAvisoDeComanda.HoraAltaColumn),Date)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.FechaColumn) = value
+                Me(Me.tableAvisoDeComanda.HoraAltaColumn) = value
             End Set
         End Property
 
@@ -14659,6 +14659,264 @@ Partial Public Class DsEmisionCocina
         End Sub
 
         Public ReadOnly Property Row() As SubSubLineasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+End Class
+
+Partial Public Class DSRecursosRed
+    Inherits Global.System.Data.DataSet
+
+    Private tableRecursosRed As RecursosRedDataTable
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, False)
+        Me.InitVars(False)
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(False), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property RecursosRed() As RecursosRedDataTable
+        Get
+            Return Me.tableRecursosRed
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DSRecursosRed = CType(MyBase.Clone,DSRecursosRed)
+        cln.InitVars
+        Return cln
+    End Function
+
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(True)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableRecursosRed = CType(MyBase.Tables("RecursosRed"),RecursosRedDataTable)
+        If (initTable = True) AndAlso (Not (Me.tableRecursosRed) Is Nothing) Then
+            Me.tableRecursosRed.InitVars
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "DSRecursosRed"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DSRecursosRed.xsd"
+        Me.EnforceConstraints = True
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableRecursosRed = New RecursosRedDataTable()
+        MyBase.Tables.Add(Me.tableRecursosRed)
+    End Sub
+
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+
+    Private Function ShouldSerializeRecursosRed() As Boolean
+        Return False
+    End Function
+
+    Public Delegate Sub RecursosRedRowChangeEventHandler(ByVal sender As Object, ByVal e As RecursosRedRowChangeEvent)
+
+    <Global.System.Serializable()>  _
+    Partial Public Class RecursosRedDataTable
+        Inherits Global.System.Data.TypedTableBase(Of RecursosRedRow)
+
+        Private columnRecurso As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "RecursosRed"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+
+        Public ReadOnly Property RecursoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRecurso
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(False)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As RecursosRedRow
+            Get
+                Return CType(Me.Rows(index),RecursosRedRow)
+            End Get
+        End Property
+
+        Public Event RecursosRedRowChanging As RecursosRedRowChangeEventHandler
+
+        Public Event RecursosRedRowChanged As RecursosRedRowChangeEventHandler
+
+        Public Event RecursosRedRowDeleting As RecursosRedRowChangeEventHandler
+
+        Public Event RecursosRedRowDeleted As RecursosRedRowChangeEventHandler
+
+        Public Overloads Sub AddRecursosRedRow(ByVal row As RecursosRedRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddRecursosRedRow(ByVal Recurso As String) As RecursosRedRow
+            Dim rowRecursosRedRow As RecursosRedRow = CType(Me.NewRow,RecursosRedRow)
+            Dim columnValuesArray() As Object = New Object() {Recurso}
+            rowRecursosRedRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowRecursosRedRow)
+            Return rowRecursosRedRow
+        End Function
+
+        Public Function FindByRecurso(ByVal Recurso As String) As RecursosRedRow
+            Return CType(Me.Rows.Find(New Object() {Recurso}),RecursosRedRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As RecursosRedDataTable = CType(MyBase.Clone,RecursosRedDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New RecursosRedDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnRecurso = MyBase.Columns("Recurso")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnRecurso = New Global.System.Data.DataColumn("Recurso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRecurso)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnRecurso}, True))
+            Me.columnRecurso.AllowDBNull = False
+        End Sub
+
+        Public Function NewRecursosRedRow() As RecursosRedRow
+            Return CType(Me.NewRow,RecursosRedRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New RecursosRedRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(RecursosRedRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent RecursosRedRowChanged(Me, New RecursosRedRowChangeEvent(CType(e.Row,RecursosRedRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent RecursosRedRowChanging(Me, New RecursosRedRowChangeEvent(CType(e.Row,RecursosRedRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent RecursosRedRowDeleted(Me, New RecursosRedRowChangeEvent(CType(e.Row,RecursosRedRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent RecursosRedRowDeleting(Me, New RecursosRedRowChangeEvent(CType(e.Row,RecursosRedRow), e.Action))
+        End Sub
+
+        Public Sub RemoveRecursosRedRow(ByVal row As RecursosRedRow)
+            Me.Rows.Remove(row)
+        End Sub
+
+    End Class
+
+    Partial Public Class RecursosRedRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableRecursosRed As RecursosRedDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableRecursosRed = CType(Me.Table,RecursosRedDataTable)
+        End Sub
+
+        Public Property Recurso() As String
+            Get
+                Return CType(Me(Me.tableRecursosRed.RecursoColumn),String)
+            End Get
+            Set
+                Me(Me.tableRecursosRed.RecursoColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class RecursosRedRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As RecursosRedRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As RecursosRedRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As RecursosRedRow
             Get
                 Return Me.eventRow
             End Get

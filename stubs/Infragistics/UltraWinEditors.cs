@@ -372,7 +372,16 @@ namespace Infragistics.Win.UltraWinEditors
             }
         }
 
-        protected virtual void OnCheckedValueChanged() { ValueChanged?.Invoke(this, EventArgs.Empty); }
+        /// <summary>The checked state as a Boolean, for bindings to Boolean columns.</summary>
+        [Bindable(true)]
+        public bool CheckedValue { get { return Checked; } set { Checked = value; } }
+        public event EventHandler CheckedValueChanged;
+
+        protected virtual void OnCheckedValueChanged()
+        {
+            ValueChanged?.Invoke(this, EventArgs.Empty);
+            CheckedValueChanged?.Invoke(this, EventArgs.Empty);
+        }
         protected override void OnCheckStateChanged(EventArgs e)
         {
             base.OnCheckStateChanged(e);
