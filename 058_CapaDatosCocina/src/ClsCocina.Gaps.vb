@@ -6,14 +6,15 @@ Partial Public Class ClsCocina
 
     ''' <summary>
     ''' A new monitor line, not yet added to the table: open (EstadoLinea 0), not passed, stamped
-    ''' with the current minute; the substitute is the one given.
+    ''' with the current minute; the substitute is the one given. Change sends number their lines
+    ''' negative; the monitor keeps the absolute numbers, as its searches do.
     ''' </summary>
     Private Function CrearLineaMonitorCocina(Terminal As Decimal, Num_Comanda As Decimal, Linea As Decimal, LineaMenu As Decimal, NumCambio As Integer, Nivel As Decimal, Unidades As Decimal, Descripcion As String, idLineaSubstituta As Integer) As DsMonitorCocina.ComandasLineasRow
         Dim dr As DsMonitorCocina.ComandasLineasRow = mDsMonitor.ComandasLineas.NewComandasLineasRow()
         dr.Terminal = Terminal
         dr.Num_Comanda = Num_Comanda
-        dr.Linea = Linea
-        dr.LineaMenu = LineaMenu
+        dr.Linea = Math.Abs(Linea)
+        dr.LineaMenu = Math.Abs(LineaMenu)
         dr.NumCambio = NumCambio
         dr.Nivel = Convert.ToByte(Nivel)
         dr.Unidades = Unidades
