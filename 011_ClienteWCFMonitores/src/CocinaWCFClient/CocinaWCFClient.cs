@@ -173,7 +173,8 @@ namespace ClienteWCFMonitores.CocinaWCFClient
         
         public System.Threading.Tasks.Task<CapaDatosCocina.DsEmisionCocina> DameEstadoComandaAsync(int numComanda, int numTerminal)
         {
-            return base.Channel.DameEstadoComandaAsync(numComanda, numTerminal);
+            // Mono's WCF client doesn't send Task-based operations; the same operation runs on a task.
+            return System.Threading.Tasks.Task.Run(() => base.Channel.DameEstadoComanda(numComanda, numTerminal));
         }
         
         public CapaDatosCocina.DsEmisionCocina DameLineasDelEstado(int numComanda, int numTerminal, ClienteWCFMonitores.CocinaWCFClient.EstadosLineaComandaMonitorCocina estado)
@@ -203,7 +204,8 @@ namespace ClienteWCFMonitores.CocinaWCFClient
         
         public System.Threading.Tasks.Task SetEstadoLineaAsync(int numComanda, int numTerminal, int numlinea, int numLineaMenu, ClienteWCFMonitores.CocinaWCFClient.EstadosLineaComandaMonitorCocina NuevoEstado, short MinutosDesdeNuevaAPasada)
         {
-            return base.Channel.SetEstadoLineaAsync(numComanda, numTerminal, numlinea, numLineaMenu, NuevoEstado, MinutosDesdeNuevaAPasada);
+            // Mono's WCF client doesn't send Task-based operations; the same operation runs on a task.
+            return System.Threading.Tasks.Task.Run(() => base.Channel.SetEstadoLinea(numComanda, numTerminal, numlinea, numLineaMenu, NuevoEstado, MinutosDesdeNuevaAPasada));
         }
     }
 }
