@@ -18,6 +18,14 @@ Public Class BotonNaranja : Inherits UserControl
         NuevaValoracion
         Personalizado
         Secundario
+        ' Styles the kitchen display (030) names.
+        NaranjaMS = Naranja
+        NaranjaRedondead = Naranja
+        Solido
+        Normal
+        Nuevo
+        Office2003
+        Guindilla
     End Enum
     Private xEstiloVisual As TipoEstiloVisual = TipoEstiloVisual.Naranja
     ''' <summary>
@@ -111,6 +119,29 @@ Public Class BotonNaranja : Inherits UserControl
         Pasar
         mas
         menos
+        ' Names the kitchen display (030) uses: arrows and navigation as the cursor icons...
+        Flecha_Arriba = 11
+        flecha_sel_arriba = 11
+        Arriba = 11
+        Flecha_Abajo = 12
+        flecha_sel_abajo = 12
+        Abajo = 12
+        Avanzar = 13
+        Siguiente = 13
+        Retroceder = 14
+        Anterior = 14
+        Primero = 15
+        Ultimo = 16
+        flecha_sel_arriba_final = 17
+        Inicio = 17
+        flecha_sel_abajo_final = 18
+        Fin = 18
+        MasAcceso = mas
+        MenosAcceso = menos
+        ' ...and those with no icon of their own here.
+        MasFinAcceso = 200
+        MenosInicioAcceso
+        error1
     End Enum
     Private xIcono As IconoBoton = IconoBoton.SinIcono     ' ICONO DEL BOTON
 
