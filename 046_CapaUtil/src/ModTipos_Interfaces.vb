@@ -61,6 +61,20 @@ Public Module zModTipos
         PrecioAlmacenExtenso
         UdsAlmacenExtenso
         Porcentaje100
+        ' Names the kitchen display (030) uses: a locked column, an editable grid, and plain
+        ' entries with no restriction of their own here.
+        Bloqueado = ColumnaNoEditable
+        Grid = GridEditable
+        Text = Ninguna
+        CajadeTexto = Ninguna
+        CajadeTextoEntero = Ninguna
+        Entero = Ninguna
+        Grid_Entero = Ninguna
+        txt_numerico = Ninguna
+        Sin_restriccion = Ninguna
+        TodoSQLSinAcentos = Ninguna
+        Disenyo_Impresion_Grid = Ninguna
+        auto_contador_IDCentro = Ninguna
     End Enum
 
     ''' <summary>

@@ -22,6 +22,28 @@ Public Class TellaNoBotonSinFoco
         Cancelar = 2
         Salir = 3
         Ayuda = 4
+        ' Names the kitchen display (030) uses, with the icon they show.
+        Ninguno = 0
+        Sin_Imagen = 0
+        TextoSolo = 0
+        Flecha_Arriba = 11
+        flecha_sel_arriba = 11
+        Arriba = 11
+        FlechaArribaMarca = 11
+        Flecha_Abajo = 12
+        flecha_sel_abajo = 12
+        Abajo = 12
+        Avanzar = 13
+        Retroceder = 14
+        Primero = 15
+        Ultimo = 16
+        flecha_sel_arriba_final = 17
+        Inicio = 17
+        flecha_sel_abajo_final = 18
+        Fin = 18
+        Flecha = CapaRecursos.BotonNaranja.IconoBoton.Flecha
+        FlechaMarca = CapaRecursos.BotonNaranja.IconoBoton.Flecha
+        Empleado = 300
     End Enum
 
     Sub New()

@@ -29,6 +29,11 @@ Public Class zMsgBox
         Pequenyo
         Medio
         Grande
+        ' Names other parts (030, 040) use: the usual size.
+        Informacion = Medio
+        Exclamacion = Medio
+        Exclamation = Medio
+        ModalSistema = Medio
     End Enum
 
     Public Class EstiloMsgBox
