@@ -165,6 +165,8 @@ namespace Infragistics.Win.UltraWinGrid
         public object ListObject { get; }
         public CellsCollection Cells { get { return cells ?? (cells = new CellsCollection(this)); } }
         public UltraGridRow ParentRow { get { return ParentCollection?.ParentRow; } }
+        /// <summary>Expands every row above this one, so it can be seen.</summary>
+        public void ExpandAncestors() { for (var p = ParentRow; p != null; p = p.ParentRow) p.Expanded = true; }
         public int Index { get { return ParentCollection == null ? -1 : ParentCollection.IndexOf(this); } }
         public int ListIndex { get { return Index; } }
         public int VisibleIndex { get { return ParentCollection == null ? -1 : ParentCollection.VisibleIndexOf(this); } }
