@@ -48,3 +48,30 @@ namespace ClienteRESTCocina
         }
     }
 }
+
+namespace ClienteRESTCocina
+{
+    /// <summary>
+    /// Stand-in for the messaging client of one point-of-sale terminal (its REST API isn't among
+    /// the files): the connection test can't reach it, says so in the log and reports False.
+    /// </summary>
+    public class ClienteRESTMensajesCocina : System.IDisposable
+    {
+        private readonly string mDireccion, mDescripcion;
+        private readonly CapaUtil.ILog mLog;
+
+        public ClienteRESTMensajesCocina(string direccion, CapaUtil.ILog log, string descripcionConexion)
+        {
+            mDireccion = direccion; mLog = log;
+            mDescripcion = string.IsNullOrEmpty(descripcionConexion) ? direccion : descripcionConexion;
+        }
+
+        public bool ProbarConexion()
+        {
+            if (mLog != null) mLog.AnyadirMensaje("Sin acceso al API de mensajes de '{0}' ({1})", mDescripcion, mDireccion);
+            return false;
+        }
+
+        public void Dispose() { }
+    }
+}
