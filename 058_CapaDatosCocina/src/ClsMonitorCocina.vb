@@ -31,6 +31,20 @@ Partial Public Class ClsMonitorCocina
         WCFComunicacionEstado = 4
         ConexionSQLConsulta = 8
         AvisosRecibidosTPV = 1024
+        ' The names the kitchen display (030) gives the same connections; Teclados (the kitchen
+        ' keyboards' warnings) has no connection of its own here.
+        TPV = RESTAvisosTPV
+        MensajesTPV = RESTAvisosTPV
+        MonitorCocina = RESTAvisosTPV
+        MonitorEntrega = RESTMonitorDeEntrega
+        MonitorEstados = RESTMonitorDeEntrega
+        MonitorEstadoLinea = WCFComunicacionEstado
+        EstadosLinea = WCFComunicacionEstado
+        MonitorConsulta = ConexionSQLConsulta
+        ConsultaMonitor = ConexionSQLConsulta
+        MonitorExterno = ConexionSQLConsulta
+        Avisos = AvisosRecibidosTPV
+        Teclados = 16
     End Enum
 
     Public Event ComandaAnyadida(ByVal dr As CabeceraComandaRow, NumeroDeComandas As Integer)

@@ -15,6 +15,11 @@ Public Enum EnumAvisosTPV
     EnSalidaDePlatos
     AlBorrarComanda
     AlServirLineaEstadoPostPasado
+    ' The names the kitchen display (030) uses.
+    NoNotificar = Desactivado
+    NotificarAlPasar = AlServirLinea
+    NotificarUltimoPlatoDeNivel = AlServirNivel
+    NotificarAlFinalizar = AlBorrarComanda
 End Enum
 
 ''' <summary>
