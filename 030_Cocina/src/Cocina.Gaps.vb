@@ -9,11 +9,11 @@ Imports CapaDatosCocina
 ''' </summary>
 Friend Structure IdComanda
     Public ReadOnly Terminal As Decimal
-    Public ReadOnly NumComanda As Decimal
+    Public ReadOnly NumeroComanda As Decimal
 
-    Public Sub New(terminal As Decimal, numComanda As Decimal)
+    Public Sub New(terminal As Decimal, numeroComanda As Decimal)
         Me.Terminal = terminal
-        Me.NumComanda = numComanda
+        Me.NumeroComanda = numeroComanda
     End Sub
 End Structure
 
@@ -53,12 +53,12 @@ Public Class ClienteMonitorDeEntregaWrapper
 
     Public Function ComandaAnyadida(dr As DsMonitorCocina.CabeceraComandaRow) As Boolean
         If Not Activo OrElse Not SeEnvia(CType(CInt(dr.Tipo_Comanda), ClsMonitorCocina.TipoComandaMostrada)) Then Return True
-        Return mCliente.SetEstado(dr.Num_Comanda, dr.Terminal, WebLink_Enums.EnumEstadoEntrega.PreparacionIniciada)
+        Return mCliente.SetEstado(dr.Num_Comanda, dr.Terminal, LantaZa.WebLink_Enums.EnumEstadoEntrega.PreparacionIniciada)
     End Function
 
     Public Function ComandaFinalizada(terminal As Decimal, numComanda As Decimal, tipo As ClsMonitorCocina.TipoComandaMostrada) As Boolean
         If Not Activo OrElse Not SeEnvia(tipo) Then Return True
-        Return mCliente.SetEstado(numComanda, terminal, WebLink_Enums.EnumEstadoEntrega.PreparacionFinalizada)
+        Return mCliente.SetEstado(numComanda, terminal, LantaZa.WebLink_Enums.EnumEstadoEntrega.PreparacionFinalizada)
     End Function
 End Class
 
@@ -96,5 +96,27 @@ Public Class FormVisorAvisos
         Next
         DialogResult = DialogResult.OK
         MyBase.OnFormClosed(e)
+    End Sub
+End Class
+
+''' <summary>
+''' The log window's calls queued on its own thread.
+''' </summary>
+Friend Delegate Sub DMensaje()
+
+''' <summary>
+''' The help topics of the kitchen display.
+''' </summary>
+Friend Enum AyudaId
+    AreaCocina = 1
+End Enum
+
+''' <summary>
+''' Sets up the kitchen display's help (CapaUtil.zClsAyuda). The help file and its topics' keys are
+''' not among the files, so no topic has a key and the help shows nothing.
+''' </summary>
+Friend Class ClsAyudaDefinir
+    Public Shared Sub Inicializar()
+        zClsAyuda.DameReferenciaKeys()
     End Sub
 End Class

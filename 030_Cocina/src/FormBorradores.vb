@@ -115,7 +115,7 @@ Public Class FormBorradores
             ' BorrarMarcados runs.
             Me.Enabled = False
             Me.Refresh()
-            Dim _Mens As String = TablasBorrar.BorrarMarcados()
+            Dim _Mens As String = TablasBorrar.BorrarMarcados(0, 0, Date.MinValue, Date.MaxValue, 0, True)
             ' An empty message means the deletion succeeded.
             If _Mens = "" Then CapaUtil.zInterCU.MessageBoxOk(("PROCESO CONCLUÍDO"), MessageBoxIcon.Information) Else CapaUtil.zInterCU.MessageBoxOk(_Mens, MessageBoxIcon.Error)
             ' This is set after any confirmed run, even one that reported an error.

@@ -160,7 +160,7 @@ Public Class FormHistorico
             End If
           Case TiposComanda.Mesa
             ComandaAlfa = $"MESA {((e.Row.Cells("NumeroReferencia").Value).ToString())} {((e.Row.Cells("NombreSalon").Value).ToString())}"
-          Case TiposComanda.Recoger
+          Case TiposComanda.Comanda
             ComandaAlfa = $"COMANDA {((e.Row.Cells("NumeroReferencia").Value).ToString())}"
           Case Else
             ComandaAlfa = "COMANDA"
@@ -207,7 +207,7 @@ Public Class FormHistorico
           Dim UdsAlia As String = zDecimales.bDec(Unidades, 0)
           Dim TipoSubLinea As Short = CShort(e.Row.Cells("TipoSubLinea").Value)
           ' A modifier sub-line with zero units is shown as "SIN" instead of "0".
-          If TipoSubLinea = ModTiposTpv.TiposSubLinea.Modificador AndAlso Unidades = 0 Then
+          If TipoSubLinea = CapaDatosCocina.ClsHistorico.TipoSublinea.FastFood AndAlso Unidades = 0 Then
             UdsAlia = "SIN"
           End If
           e.Row.Cells("UdsAlfa").Value = UdsAlia

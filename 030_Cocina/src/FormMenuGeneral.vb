@@ -198,13 +198,13 @@ Public Class FormMenuGeneral
 	End Sub
 
 	Private Sub DiseñoDeImpresiónToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DiseñoDeImpresiónToolStripMenuItem.Click
-		Using disegnador = ClsGeneradorDisenyadoresImpresion.GenerarDisenyador(enumMascaraNombreDisenyo.TPV)
+		Using disegnador = ClsGeneradorDisenyadoresImpresion.GenerarDisenyador(enumMascaraNombreDisenyo.MONMAT)
 			disegnador.ShowDialog()
 		End Using
 	End Sub
 
 	Private Sub DiseñoDeImpresiónDriverToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DiseñoDeImpresiónDriverToolStripMenuItem.Click
-		Using disegnador = ClsGeneradorDisenyadoresImpresion.GenerarDisenyador(enumMascaraNombreDisenyo.DRIVER)
+		Using disegnador = ClsGeneradorDisenyadoresImpresion.GenerarDisenyador(enumMascaraNombreDisenyo.MONDRV)
 			disegnador.ShowDialog()
 		End Using
 	End Sub

@@ -529,9 +529,9 @@ Public Class FormMonitorCocina
             Dim tipo As String
 
             Select Case mComandaMostrada.Tipo_Comanda
-                Case CapaDatosCocina.ClsEnumTipoComandaVenta.ComandaTab
+                Case ClsMonitorCocina.TipoComandaMostrada.Barra
                     tipo = "Tab"
-                Case CapaDatosCocina.ClsEnumTipoComandaVenta.ComandaSDO
+                Case ClsMonitorCocina.TipoComandaMostrada.ServicioADomicilio
                     tipo = "SDO"
                 Case Else
                     tipo = "Mesa"
@@ -558,7 +558,7 @@ Public Class FormMonitorCocina
             If ClsGestorImpresorasXSalon.DameInstancia.HayImpresorasXSalonConfiguradas Then
 
                 Dim NumSalon As Decimal
-                If comanda.Tipo_Comanda = ClsEnumTipoComandaVenta.ComandaSDO Then
+                If comanda.Tipo_Comanda = ClsMonitorCocina.TipoComandaMostrada.ServicioADomicilio Then
                     NumSalon = 99
                 Else
                     NumSalon = comanda.Salon_Barra
