@@ -23,8 +23,12 @@ Public Class zsCapaDatos
             Return Falta
         End If
 
-        ' Connects by SQL to the local server "." using the database name from CadenaNombreBD.
-        Dim ConexionDatos As New CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL(CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQLBrowser, "ConexCocina", ".", CapaUtil.zClsAplicacion.Sql.CadenaNombreBD)
+        ' Connects by SQL to the server and login of the CocinaConnectionString setting (this
+        ' machine by default) using the database name from CadenaNombreBD.
+        Dim Servidor As New System.Data.SqlClient.SqlConnectionStringBuilder(My.MySettings.Default.CocinaConnectionString)
+        Dim ConexionDatos As New CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL(CapaUtil.zClsAplicacion.ConexBdp.ConexionSQL.EnumTipoConexionDatos.SQLBrowser, "ConexCocina", Servidor.DataSource, CapaUtil.zClsAplicacion.Sql.CadenaNombreBD)
+        ConexionDatos.Usuario = Servidor.UserID
+        ConexionDatos.Password = Servidor.Password
         Dim Conex As New CapaUtil.zClsAplicacion.ConexBdp(ConexionDatos)
         Conex.DescativarWCF()
 
