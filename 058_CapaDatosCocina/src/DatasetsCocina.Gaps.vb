@@ -15,74 +15,13 @@ Partial Public Class DsCocina
         End If
     End Sub
 
-    Private Function ShouldSerializeCocina_Cabecera() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Nivel() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Lineas() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Comentarios_Lineas() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Menu() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Fastfood() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Suplementos() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Comentarios_Menu() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Comentarios_Suplementos() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Packs() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCocina_Suplementos_Packs() As Boolean
-        Return False
-    End Function
-
     Public Delegate Sub Cocina_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_CabeceraRowChangeEvent)
 
     Public Delegate Sub Cocina_NivelRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_NivelRowChangeEvent)
 
-    Public Delegate Sub Cocina_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_LineasRowChangeEvent)
-
-    Public Delegate Sub Cocina_Comentarios_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_Comentarios_LineasRowChangeEvent)
-
-    Public Delegate Sub Cocina_MenuRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_MenuRowChangeEvent)
-
-    Public Delegate Sub Cocina_FastfoodRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_FastfoodRowChangeEvent)
-
-    Public Delegate Sub Cocina_SuplementosRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_SuplementosRowChangeEvent)
-
-    Public Delegate Sub Cocina_Comentarios_MenuRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_Comentarios_MenuRowChangeEvent)
-
-    Public Delegate Sub Cocina_Comentarios_SuplementosRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_Comentarios_SuplementosRowChangeEvent)
-
-    Public Delegate Sub Cocina_PacksRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_PacksRowChangeEvent)
-
-    Public Delegate Sub Cocina_Suplementos_PacksRowChangeEventHandler(ByVal sender As Object, ByVal e As Cocina_Suplementos_PacksRowChangeEvent)
-
     Partial Public Class Cocina_CabeceraDataTable
         Inherits Global.System.Data.TypedTableBase(Of Cocina_CabeceraRow)
+
 
         Public Sub New()
             MyBase.New
@@ -106,11 +45,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -371,11 +305,6 @@ Partial Public Class DsCocina
     Partial Public Class Cocina_NivelDataTable
         Inherits Global.System.Data.TypedTableBase(Of Cocina_NivelRow)
 
-        Public Event Cocina_NivelRowChanged As Cocina_NivelRowChangeEventHandler
-
-        Public Event Cocina_NivelRowDeleting As Cocina_NivelRowChangeEventHandler
-
-        Public Event Cocina_NivelRowDeleted As Cocina_NivelRowChangeEventHandler
 
         Public Overloads Sub AddCocina_NivelRow(ByVal row As Cocina_NivelRow)
             Me.Rows.Add(row)
@@ -391,12 +320,6 @@ Partial Public Class DsCocina
 
         Public Function FindByIdNivel(ByVal Id As Decimal, ByVal Nivel As Decimal) As Cocina_NivelRow
             Return CType(Me.Rows.Find(New Object() {Id, Nivel}),Cocina_NivelRow)
-        End Function
-
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As Cocina_NivelDataTable = CType(MyBase.Clone,Cocina_NivelDataTable)
-            cln.InitVars
-            Return cln
         End Function
 
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
@@ -430,28 +353,9 @@ Partial Public Class DsCocina
             Return GetType(Cocina_NivelRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_NivelRowChanged(Me, New Cocina_NivelRowChangeEvent(CType(e.Row,Cocina_NivelRow), e.Action))
-        End Sub
-
         Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowChanging(e)
             RaiseEvent Cocina_NivelRowChanging(Me, New Cocina_NivelRowChangeEvent(CType(e.Row,Cocina_NivelRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_NivelRowDeleted(Me, New Cocina_NivelRowChangeEvent(CType(e.Row,Cocina_NivelRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_NivelRowDeleting(Me, New Cocina_NivelRowChangeEvent(CType(e.Row,Cocina_NivelRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_NivelRow(ByVal row As Cocina_NivelRow)
-            Me.Rows.Remove(row)
         End Sub
 
     End Class
@@ -461,31 +365,14 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_LineasRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnNivel As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
-        Private columnUnidadesEnComanda As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
         Private columnDescripcion_Ticket As Global.System.Data.DataColumn
-
         Private columnPrecio As Global.System.Data.DataColumn
-
         Private columnTotal_Linea As Global.System.Data.DataColumn
-
-        Private columnEs_Principal As Global.System.Data.DataColumn
-
-        Private columnEsCambioDeUnidades As Global.System.Data.DataColumn
-
-        Private columnDestacar As Global.System.Data.DataColumn
-
         Private columnLinea_Cambio As Global.System.Data.DataColumn
-
         Private columnSubmesa As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -512,11 +399,6 @@ Partial Public Class DsCocina
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnId
@@ -538,12 +420,6 @@ Partial Public Class DsCocina
         Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnUnidades
-            End Get
-        End Property
-
-        Public ReadOnly Property UnidadesEnComandaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUnidadesEnComanda
             End Get
         End Property
 
@@ -571,24 +447,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public ReadOnly Property Es_PrincipalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEs_Principal
-            End Get
-        End Property
-
-        Public ReadOnly Property EsCambioDeUnidadesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEsCambioDeUnidades
-            End Get
-        End Property
-
-        Public ReadOnly Property DestacarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDestacar
-            End Get
-        End Property
-
         Public ReadOnly Property Linea_CambioColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnLinea_Cambio
@@ -613,14 +471,6 @@ Partial Public Class DsCocina
                 Return CType(Me.Rows(index),Cocina_LineasRow)
             End Get
         End Property
-
-        Public Event Cocina_LineasRowChanging As Cocina_LineasRowChangeEventHandler
-
-        Public Event Cocina_LineasRowChanged As Cocina_LineasRowChangeEventHandler
-
-        Public Event Cocina_LineasRowDeleting As Cocina_LineasRowChangeEventHandler
-
-        Public Event Cocina_LineasRowDeleted As Cocina_LineasRowChangeEventHandler
 
         Public Overloads Sub AddCocina_LineasRow(ByVal row As Cocina_LineasRow)
             Me.Rows.Add(row)
@@ -653,14 +503,10 @@ Partial Public Class DsCocina
             Me.columnNivel = MyBase.Columns("Nivel")
             Me.columnLinea = MyBase.Columns("Linea")
             Me.columnUnidades = MyBase.Columns("Unidades")
-            Me.columnUnidadesEnComanda = MyBase.Columns("UnidadesEnComanda")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
             Me.columnDescripcion_Ticket = MyBase.Columns("Descripcion_Ticket")
             Me.columnPrecio = MyBase.Columns("Precio")
             Me.columnTotal_Linea = MyBase.Columns("Total_Linea")
-            Me.columnEs_Principal = MyBase.Columns("Es_Principal")
-            Me.columnEsCambioDeUnidades = MyBase.Columns("EsCambioDeUnidades")
-            Me.columnDestacar = MyBase.Columns("Destacar")
             Me.columnLinea_Cambio = MyBase.Columns("Linea_Cambio")
             Me.columnSubmesa = MyBase.Columns("Submesa")
         End Sub
@@ -674,8 +520,7 @@ Partial Public Class DsCocina
             MyBase.Columns.Add(Me.columnLinea)
             Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidades)
-            Me.columnUnidadesEnComanda = New Global.System.Data.DataColumn("UnidadesEnComanda", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUnidadesEnComanda)
+            MyBase.Columns.Add("UnidadesEnComanda", GetType(Decimal))
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
             Me.columnDescripcion_Ticket = New Global.System.Data.DataColumn("Descripcion_Ticket", GetType(String), Nothing, Global.System.Data.MappingType.Element)
@@ -684,12 +529,9 @@ Partial Public Class DsCocina
             MyBase.Columns.Add(Me.columnPrecio)
             Me.columnTotal_Linea = New Global.System.Data.DataColumn("Total_Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTotal_Linea)
-            Me.columnEs_Principal = New Global.System.Data.DataColumn("Es_Principal", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEs_Principal)
-            Me.columnEsCambioDeUnidades = New Global.System.Data.DataColumn("EsCambioDeUnidades", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEsCambioDeUnidades)
-            Me.columnDestacar = New Global.System.Data.DataColumn("Destacar", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDestacar)
+            MyBase.Columns.Add("Es_Principal", GetType(Boolean))
+            MyBase.Columns.Add("EsCambioDeUnidades", GetType(Boolean))
+            MyBase.Columns.Add("Destacar", GetType(Boolean))
             Me.columnLinea_Cambio = New Global.System.Data.DataColumn("Linea_Cambio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea_Cambio)
             Me.columnSubmesa = New Global.System.Data.DataColumn("Submesa", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
@@ -699,21 +541,17 @@ Partial Public Class DsCocina
             Me.columnNivel.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
-            Me.columnUnidadesEnComanda.AllowDBNull = False
+            MyBase.Columns("UnidadesEnComanda").AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
             Me.columnDescripcion_Ticket.AllowDBNull = False
             Me.columnPrecio.AllowDBNull = False
             Me.columnTotal_Linea.AllowDBNull = False
-            Me.columnEs_Principal.AllowDBNull = False
-            Me.columnEsCambioDeUnidades.AllowDBNull = False
-            Me.columnDestacar.AllowDBNull = False
+            MyBase.Columns("Es_Principal").AllowDBNull = False
+            MyBase.Columns("EsCambioDeUnidades").AllowDBNull = False
+            MyBase.Columns("Destacar").AllowDBNull = False
             Me.columnLinea_Cambio.AllowDBNull = False
             Me.columnSubmesa.AllowDBNull = False
         End Sub
-
-        Public Function NewCocina_LineasRow() As Cocina_LineasRow
-            Return CType(Me.NewRow,Cocina_LineasRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_LineasRow(builder)
@@ -723,30 +561,6 @@ Partial Public Class DsCocina
             Return GetType(Cocina_LineasRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_LineasRowChanged(Me, New Cocina_LineasRowChangeEvent(CType(e.Row,Cocina_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_LineasRowChanging(Me, New Cocina_LineasRowChangeEvent(CType(e.Row,Cocina_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_LineasRowDeleted(Me, New Cocina_LineasRowChangeEvent(CType(e.Row,Cocina_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_LineasRowDeleting(Me, New Cocina_LineasRowChangeEvent(CType(e.Row,Cocina_LineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_LineasRow(ByVal row As Cocina_LineasRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -754,13 +568,9 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_Comentarios_LineasRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnLinea_Cocina As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -785,11 +595,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -835,14 +640,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public Event Cocina_Comentarios_LineasRowChanging As Cocina_Comentarios_LineasRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_LineasRowChanged As Cocina_Comentarios_LineasRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_LineasRowDeleting As Cocina_Comentarios_LineasRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_LineasRowDeleted As Cocina_Comentarios_LineasRowChangeEventHandler
-
         Public Overloads Sub AddCocina_Comentarios_LineasRow(ByVal row As Cocina_Comentarios_LineasRow)
             Me.Rows.Add(row)
         End Sub
@@ -853,10 +650,6 @@ Partial Public Class DsCocina
             rowCocina_Comentarios_LineasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowCocina_Comentarios_LineasRow)
             Return rowCocina_Comentarios_LineasRow
-        End Function
-
-        Public Function FindByIdLinea_CocinaLinea(ByVal Id As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea As Decimal) As Cocina_Comentarios_LineasRow
-            Return CType(Me.Rows.Find(New Object() {Id, Linea_Cocina, Linea}),Cocina_Comentarios_LineasRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -896,10 +689,6 @@ Partial Public Class DsCocina
             Me.columnDescripcion.AllowDBNull = False
         End Sub
 
-        Public Function NewCocina_Comentarios_LineasRow() As Cocina_Comentarios_LineasRow
-            Return CType(Me.NewRow,Cocina_Comentarios_LineasRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_Comentarios_LineasRow(builder)
         End Function
@@ -908,30 +697,6 @@ Partial Public Class DsCocina
             Return GetType(Cocina_Comentarios_LineasRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_Comentarios_LineasRowChanged(Me, New Cocina_Comentarios_LineasRowChangeEvent(CType(e.Row,Cocina_Comentarios_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_Comentarios_LineasRowChanging(Me, New Cocina_Comentarios_LineasRowChangeEvent(CType(e.Row,Cocina_Comentarios_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_Comentarios_LineasRowDeleted(Me, New Cocina_Comentarios_LineasRowChangeEvent(CType(e.Row,Cocina_Comentarios_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_Comentarios_LineasRowDeleting(Me, New Cocina_Comentarios_LineasRowChangeEvent(CType(e.Row,Cocina_Comentarios_LineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_Comentarios_LineasRow(ByVal row As Cocina_Comentarios_LineasRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -939,21 +704,11 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_MenuRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnNivel As Global.System.Data.DataColumn
-
         Private columnLinea_Cocina As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
-        Private columnUnidadesEnComanda As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnEsCambioDeUnidades As Global.System.Data.DataColumn
-
         Private columnLinea_Cambio As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -978,11 +733,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -1015,21 +765,9 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public ReadOnly Property UnidadesEnComandaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUnidadesEnComanda
-            End Get
-        End Property
-
         Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnDescripcion
-            End Get
-        End Property
-
-        Public ReadOnly Property EsCambioDeUnidadesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEsCambioDeUnidades
             End Get
         End Property
 
@@ -1052,30 +790,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public Event Cocina_MenuRowChanging As Cocina_MenuRowChangeEventHandler
-
-        Public Event Cocina_MenuRowChanged As Cocina_MenuRowChangeEventHandler
-
-        Public Event Cocina_MenuRowDeleting As Cocina_MenuRowChangeEventHandler
-
-        Public Event Cocina_MenuRowDeleted As Cocina_MenuRowChangeEventHandler
-
-        Public Overloads Sub AddCocina_MenuRow(ByVal row As Cocina_MenuRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddCocina_MenuRow(ByVal Id As Decimal, ByVal Nivel As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea As Decimal, ByVal Unidades As Decimal, ByVal UnidadesEnComanda As Decimal, ByVal Descripcion As String, ByVal EsCambioDeUnidades As Boolean, ByVal Linea_Cambio As Decimal) As Cocina_MenuRow
-            Dim rowCocina_MenuRow As Cocina_MenuRow = CType(Me.NewRow,Cocina_MenuRow)
-            Dim columnValuesArray() As Object = New Object() {Id, Nivel, Linea_Cocina, Linea, Unidades, UnidadesEnComanda, Descripcion, EsCambioDeUnidades, Linea_Cambio}
-            rowCocina_MenuRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCocina_MenuRow)
-            Return rowCocina_MenuRow
-        End Function
-
-        Public Function FindByIdLinea_CocinaLinea(ByVal Id As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea As Decimal) As Cocina_MenuRow
-            Return CType(Me.Rows.Find(New Object() {Id, Linea_Cocina, Linea}),Cocina_MenuRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Cocina_MenuDataTable = CType(MyBase.Clone,Cocina_MenuDataTable)
             cln.InitVars
@@ -1092,9 +806,7 @@ Partial Public Class DsCocina
             Me.columnLinea_Cocina = MyBase.Columns("Linea_Cocina")
             Me.columnLinea = MyBase.Columns("Linea")
             Me.columnUnidades = MyBase.Columns("Unidades")
-            Me.columnUnidadesEnComanda = MyBase.Columns("UnidadesEnComanda")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnEsCambioDeUnidades = MyBase.Columns("EsCambioDeUnidades")
             Me.columnLinea_Cambio = MyBase.Columns("Linea_Cambio")
         End Sub
 
@@ -1109,12 +821,10 @@ Partial Public Class DsCocina
             MyBase.Columns.Add(Me.columnLinea)
             Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidades)
-            Me.columnUnidadesEnComanda = New Global.System.Data.DataColumn("UnidadesEnComanda", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUnidadesEnComanda)
+            MyBase.Columns.Add("UnidadesEnComanda", GetType(Decimal))
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnEsCambioDeUnidades = New Global.System.Data.DataColumn("EsCambioDeUnidades", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEsCambioDeUnidades)
+            MyBase.Columns.Add("EsCambioDeUnidades", GetType(Boolean))
             Me.columnLinea_Cambio = New Global.System.Data.DataColumn("Linea_Cambio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea_Cambio)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId, Me.columnLinea_Cocina, Me.columnLinea}, True))
@@ -1123,15 +833,11 @@ Partial Public Class DsCocina
             Me.columnLinea_Cocina.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
-            Me.columnUnidadesEnComanda.AllowDBNull = False
+            MyBase.Columns("UnidadesEnComanda").AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnEsCambioDeUnidades.AllowDBNull = False
+            MyBase.Columns("EsCambioDeUnidades").AllowDBNull = False
             Me.columnLinea_Cambio.AllowDBNull = False
         End Sub
-
-        Public Function NewCocina_MenuRow() As Cocina_MenuRow
-            Return CType(Me.NewRow,Cocina_MenuRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_MenuRow(builder)
@@ -1141,30 +847,6 @@ Partial Public Class DsCocina
             Return GetType(Cocina_MenuRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_MenuRowChanged(Me, New Cocina_MenuRowChangeEvent(CType(e.Row,Cocina_MenuRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_MenuRowChanging(Me, New Cocina_MenuRowChangeEvent(CType(e.Row,Cocina_MenuRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_MenuRowDeleted(Me, New Cocina_MenuRowChangeEvent(CType(e.Row,Cocina_MenuRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_MenuRowDeleting(Me, New Cocina_MenuRowChangeEvent(CType(e.Row,Cocina_MenuRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_MenuRow(ByVal row As Cocina_MenuRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -1172,16 +854,10 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_FastfoodRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnLinea_Cocina As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnDestacar As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -1205,11 +881,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -1242,12 +913,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public ReadOnly Property DestacarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDestacar
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -1261,14 +926,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public Event Cocina_FastfoodRowChanging As Cocina_FastfoodRowChangeEventHandler
-
-        Public Event Cocina_FastfoodRowChanged As Cocina_FastfoodRowChangeEventHandler
-
-        Public Event Cocina_FastfoodRowDeleting As Cocina_FastfoodRowChangeEventHandler
-
-        Public Event Cocina_FastfoodRowDeleted As Cocina_FastfoodRowChangeEventHandler
-
         Public Overloads Sub AddCocina_FastfoodRow(ByVal row As Cocina_FastfoodRow)
             Me.Rows.Add(row)
         End Sub
@@ -1279,10 +936,6 @@ Partial Public Class DsCocina
             rowCocina_FastfoodRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowCocina_FastfoodRow)
             Return rowCocina_FastfoodRow
-        End Function
-
-        Public Function FindByIdLinea_CocinaLinea(ByVal Id As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea As Decimal) As Cocina_FastfoodRow
-            Return CType(Me.Rows.Find(New Object() {Id, Linea_Cocina, Linea}),Cocina_FastfoodRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -1301,7 +954,6 @@ Partial Public Class DsCocina
             Me.columnLinea = MyBase.Columns("Linea")
             Me.columnUnidades = MyBase.Columns("Unidades")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnDestacar = MyBase.Columns("Destacar")
         End Sub
 
         Private Sub InitClass()
@@ -1315,20 +967,15 @@ Partial Public Class DsCocina
             MyBase.Columns.Add(Me.columnUnidades)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnDestacar = New Global.System.Data.DataColumn("Destacar", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDestacar)
+            MyBase.Columns.Add("Destacar", GetType(Boolean))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId, Me.columnLinea_Cocina, Me.columnLinea}, True))
             Me.columnId.AllowDBNull = False
             Me.columnLinea_Cocina.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnDestacar.AllowDBNull = False
+            MyBase.Columns("Destacar").AllowDBNull = False
         End Sub
-
-        Public Function NewCocina_FastfoodRow() As Cocina_FastfoodRow
-            Return CType(Me.NewRow,Cocina_FastfoodRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_FastfoodRow(builder)
@@ -1338,30 +985,6 @@ Partial Public Class DsCocina
             Return GetType(Cocina_FastfoodRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_FastfoodRowChanged(Me, New Cocina_FastfoodRowChangeEvent(CType(e.Row,Cocina_FastfoodRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_FastfoodRowChanging(Me, New Cocina_FastfoodRowChangeEvent(CType(e.Row,Cocina_FastfoodRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_FastfoodRowDeleted(Me, New Cocina_FastfoodRowChangeEvent(CType(e.Row,Cocina_FastfoodRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_FastfoodRowDeleting(Me, New Cocina_FastfoodRowChangeEvent(CType(e.Row,Cocina_FastfoodRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_FastfoodRow(ByVal row As Cocina_FastfoodRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -1369,13 +992,9 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_SuplementosRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnLinea_Cocina As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -1400,11 +1019,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -1450,14 +1064,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public Event Cocina_SuplementosRowChanging As Cocina_SuplementosRowChangeEventHandler
-
-        Public Event Cocina_SuplementosRowChanged As Cocina_SuplementosRowChangeEventHandler
-
-        Public Event Cocina_SuplementosRowDeleting As Cocina_SuplementosRowChangeEventHandler
-
-        Public Event Cocina_SuplementosRowDeleted As Cocina_SuplementosRowChangeEventHandler
-
         Public Overloads Sub AddCocina_SuplementosRow(ByVal row As Cocina_SuplementosRow)
             Me.Rows.Add(row)
         End Sub
@@ -1468,10 +1074,6 @@ Partial Public Class DsCocina
             rowCocina_SuplementosRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowCocina_SuplementosRow)
             Return rowCocina_SuplementosRow
-        End Function
-
-        Public Function FindByIdLinea_CocinaLinea(ByVal Id As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea As Decimal) As Cocina_SuplementosRow
-            Return CType(Me.Rows.Find(New Object() {Id, Linea_Cocina, Linea}),Cocina_SuplementosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -1511,10 +1113,6 @@ Partial Public Class DsCocina
             Me.columnDescripcion.AllowDBNull = False
         End Sub
 
-        Public Function NewCocina_SuplementosRow() As Cocina_SuplementosRow
-            Return CType(Me.NewRow,Cocina_SuplementosRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_SuplementosRow(builder)
         End Function
@@ -1523,30 +1121,6 @@ Partial Public Class DsCocina
             Return GetType(Cocina_SuplementosRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_SuplementosRowChanged(Me, New Cocina_SuplementosRowChangeEvent(CType(e.Row,Cocina_SuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_SuplementosRowChanging(Me, New Cocina_SuplementosRowChangeEvent(CType(e.Row,Cocina_SuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_SuplementosRowDeleted(Me, New Cocina_SuplementosRowChangeEvent(CType(e.Row,Cocina_SuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_SuplementosRowDeleting(Me, New Cocina_SuplementosRowChangeEvent(CType(e.Row,Cocina_SuplementosRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_SuplementosRow(ByVal row As Cocina_SuplementosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -1554,17 +1128,11 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_Comentarios_MenuRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnNivel As Global.System.Data.DataColumn
-
         Private columnLinea_Cocina As Global.System.Data.DataColumn
-
         Private columnLinea_Menu As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -1589,11 +1157,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -1651,30 +1214,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public Event Cocina_Comentarios_MenuRowChanging As Cocina_Comentarios_MenuRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_MenuRowChanged As Cocina_Comentarios_MenuRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_MenuRowDeleting As Cocina_Comentarios_MenuRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_MenuRowDeleted As Cocina_Comentarios_MenuRowChangeEventHandler
-
-        Public Overloads Sub AddCocina_Comentarios_MenuRow(ByVal row As Cocina_Comentarios_MenuRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddCocina_Comentarios_MenuRow(ByVal Id As Decimal, ByVal Nivel As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea_Menu As Decimal, ByVal Linea As Decimal, ByVal Unidades As Decimal, ByVal Descripcion As String) As Cocina_Comentarios_MenuRow
-            Dim rowCocina_Comentarios_MenuRow As Cocina_Comentarios_MenuRow = CType(Me.NewRow,Cocina_Comentarios_MenuRow)
-            Dim columnValuesArray() As Object = New Object() {Id, Nivel, Linea_Cocina, Linea_Menu, Linea, Unidades, Descripcion}
-            rowCocina_Comentarios_MenuRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowCocina_Comentarios_MenuRow)
-            Return rowCocina_Comentarios_MenuRow
-        End Function
-
-        Public Function FindByIdLinea_CocinaLinea_MenuLinea(ByVal Id As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea_Menu As Decimal, ByVal Linea As Decimal) As Cocina_Comentarios_MenuRow
-            Return CType(Me.Rows.Find(New Object() {Id, Linea_Cocina, Linea_Menu, Linea}),Cocina_Comentarios_MenuRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Cocina_Comentarios_MenuDataTable = CType(MyBase.Clone,Cocina_Comentarios_MenuDataTable)
             cln.InitVars
@@ -1720,10 +1259,6 @@ Partial Public Class DsCocina
             Me.columnDescripcion.AllowDBNull = False
         End Sub
 
-        Public Function NewCocina_Comentarios_MenuRow() As Cocina_Comentarios_MenuRow
-            Return CType(Me.NewRow,Cocina_Comentarios_MenuRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_Comentarios_MenuRow(builder)
         End Function
@@ -1732,30 +1267,6 @@ Partial Public Class DsCocina
             Return GetType(Cocina_Comentarios_MenuRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_Comentarios_MenuRowChanged(Me, New Cocina_Comentarios_MenuRowChangeEvent(CType(e.Row,Cocina_Comentarios_MenuRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_Comentarios_MenuRowChanging(Me, New Cocina_Comentarios_MenuRowChangeEvent(CType(e.Row,Cocina_Comentarios_MenuRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_Comentarios_MenuRowDeleted(Me, New Cocina_Comentarios_MenuRowChangeEvent(CType(e.Row,Cocina_Comentarios_MenuRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_Comentarios_MenuRowDeleting(Me, New Cocina_Comentarios_MenuRowChangeEvent(CType(e.Row,Cocina_Comentarios_MenuRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_Comentarios_MenuRow(ByVal row As Cocina_Comentarios_MenuRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -1763,15 +1274,10 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_Comentarios_SuplementosRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnLinea_Cocina As Global.System.Data.DataColumn
-
         Private columnLinea_Suplementos As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -1796,11 +1302,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -1852,14 +1353,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public Event Cocina_Comentarios_SuplementosRowChanging As Cocina_Comentarios_SuplementosRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_SuplementosRowChanged As Cocina_Comentarios_SuplementosRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_SuplementosRowDeleting As Cocina_Comentarios_SuplementosRowChangeEventHandler
-
-        Public Event Cocina_Comentarios_SuplementosRowDeleted As Cocina_Comentarios_SuplementosRowChangeEventHandler
-
         Public Overloads Sub AddCocina_Comentarios_SuplementosRow(ByVal row As Cocina_Comentarios_SuplementosRow)
             Me.Rows.Add(row)
         End Sub
@@ -1870,10 +1363,6 @@ Partial Public Class DsCocina
             rowCocina_Comentarios_SuplementosRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowCocina_Comentarios_SuplementosRow)
             Return rowCocina_Comentarios_SuplementosRow
-        End Function
-
-        Public Function FindByIdLinea_CocinaLinea_SuplementosLinea(ByVal Id As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea_Suplementos As Decimal, ByVal Linea As Decimal) As Cocina_Comentarios_SuplementosRow
-            Return CType(Me.Rows.Find(New Object() {Id, Linea_Cocina, Linea_Suplementos, Linea}),Cocina_Comentarios_SuplementosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -1917,10 +1406,6 @@ Partial Public Class DsCocina
             Me.columnDescripcion.AllowDBNull = False
         End Sub
 
-        Public Function NewCocina_Comentarios_SuplementosRow() As Cocina_Comentarios_SuplementosRow
-            Return CType(Me.NewRow,Cocina_Comentarios_SuplementosRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_Comentarios_SuplementosRow(builder)
         End Function
@@ -1929,30 +1414,6 @@ Partial Public Class DsCocina
             Return GetType(Cocina_Comentarios_SuplementosRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_Comentarios_SuplementosRowChanged(Me, New Cocina_Comentarios_SuplementosRowChangeEvent(CType(e.Row,Cocina_Comentarios_SuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_Comentarios_SuplementosRowChanging(Me, New Cocina_Comentarios_SuplementosRowChangeEvent(CType(e.Row,Cocina_Comentarios_SuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_Comentarios_SuplementosRowDeleted(Me, New Cocina_Comentarios_SuplementosRowChangeEvent(CType(e.Row,Cocina_Comentarios_SuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_Comentarios_SuplementosRowDeleting(Me, New Cocina_Comentarios_SuplementosRowChangeEvent(CType(e.Row,Cocina_Comentarios_SuplementosRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_Comentarios_SuplementosRow(ByVal row As Cocina_Comentarios_SuplementosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -1960,16 +1421,10 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_PacksRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnLinea_Cocina As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnDestacar As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -1993,11 +1448,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -2030,12 +1480,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public ReadOnly Property DestacarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDestacar
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -2049,14 +1493,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public Event Cocina_PacksRowChanging As Cocina_PacksRowChangeEventHandler
-
-        Public Event Cocina_PacksRowChanged As Cocina_PacksRowChangeEventHandler
-
-        Public Event Cocina_PacksRowDeleting As Cocina_PacksRowChangeEventHandler
-
-        Public Event Cocina_PacksRowDeleted As Cocina_PacksRowChangeEventHandler
-
         Public Overloads Sub AddCocina_PacksRow(ByVal row As Cocina_PacksRow)
             Me.Rows.Add(row)
         End Sub
@@ -2067,10 +1503,6 @@ Partial Public Class DsCocina
             rowCocina_PacksRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowCocina_PacksRow)
             Return rowCocina_PacksRow
-        End Function
-
-        Public Function FindByIdLinea_CocinaLinea(ByVal Id As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea As Decimal) As Cocina_PacksRow
-            Return CType(Me.Rows.Find(New Object() {Id, Linea_Cocina, Linea}),Cocina_PacksRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -2089,7 +1521,6 @@ Partial Public Class DsCocina
             Me.columnLinea = MyBase.Columns("Linea")
             Me.columnUnidades = MyBase.Columns("Unidades")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnDestacar = MyBase.Columns("Destacar")
         End Sub
 
         Private Sub InitClass()
@@ -2103,20 +1534,15 @@ Partial Public Class DsCocina
             MyBase.Columns.Add(Me.columnUnidades)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnDestacar = New Global.System.Data.DataColumn("Destacar", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDestacar)
+            MyBase.Columns.Add("Destacar", GetType(Boolean))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId, Me.columnLinea_Cocina, Me.columnLinea}, True))
             Me.columnId.AllowDBNull = False
             Me.columnLinea_Cocina.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnDestacar.AllowDBNull = False
+            MyBase.Columns("Destacar").AllowDBNull = False
         End Sub
-
-        Public Function NewCocina_PacksRow() As Cocina_PacksRow
-            Return CType(Me.NewRow,Cocina_PacksRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_PacksRow(builder)
@@ -2126,30 +1552,6 @@ Partial Public Class DsCocina
             Return GetType(Cocina_PacksRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_PacksRowChanged(Me, New Cocina_PacksRowChangeEvent(CType(e.Row,Cocina_PacksRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_PacksRowChanging(Me, New Cocina_PacksRowChangeEvent(CType(e.Row,Cocina_PacksRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_PacksRowDeleted(Me, New Cocina_PacksRowChangeEvent(CType(e.Row,Cocina_PacksRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_PacksRowDeleting(Me, New Cocina_PacksRowChangeEvent(CType(e.Row,Cocina_PacksRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_PacksRow(ByVal row As Cocina_PacksRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -2157,15 +1559,10 @@ Partial Public Class DsCocina
         Inherits Global.System.Data.TypedTableBase(Of Cocina_Suplementos_PacksRow)
 
         Private columnId As Global.System.Data.DataColumn
-
         Private columnLinea_Cocina As Global.System.Data.DataColumn
-
         Private columnLinea_pack As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -2190,11 +1587,6 @@ Partial Public Class DsCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
@@ -2246,14 +1638,6 @@ Partial Public Class DsCocina
             End Get
         End Property
 
-        Public Event Cocina_Suplementos_PacksRowChanging As Cocina_Suplementos_PacksRowChangeEventHandler
-
-        Public Event Cocina_Suplementos_PacksRowChanged As Cocina_Suplementos_PacksRowChangeEventHandler
-
-        Public Event Cocina_Suplementos_PacksRowDeleting As Cocina_Suplementos_PacksRowChangeEventHandler
-
-        Public Event Cocina_Suplementos_PacksRowDeleted As Cocina_Suplementos_PacksRowChangeEventHandler
-
         Public Overloads Sub AddCocina_Suplementos_PacksRow(ByVal row As Cocina_Suplementos_PacksRow)
             Me.Rows.Add(row)
         End Sub
@@ -2264,10 +1648,6 @@ Partial Public Class DsCocina
             rowCocina_Suplementos_PacksRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowCocina_Suplementos_PacksRow)
             Return rowCocina_Suplementos_PacksRow
-        End Function
-
-        Public Function FindByIdLinea_CocinaLinea_packLinea(ByVal Id As Decimal, ByVal Linea_Cocina As Decimal, ByVal Linea_pack As Decimal, ByVal Linea As Decimal) As Cocina_Suplementos_PacksRow
-            Return CType(Me.Rows.Find(New Object() {Id, Linea_Cocina, Linea_pack, Linea}),Cocina_Suplementos_PacksRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -2311,10 +1691,6 @@ Partial Public Class DsCocina
             Me.columnDescripcion.AllowDBNull = False
         End Sub
 
-        Public Function NewCocina_Suplementos_PacksRow() As Cocina_Suplementos_PacksRow
-            Return CType(Me.NewRow,Cocina_Suplementos_PacksRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New Cocina_Suplementos_PacksRow(builder)
         End Function
@@ -2322,30 +1698,6 @@ Partial Public Class DsCocina
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(Cocina_Suplementos_PacksRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent Cocina_Suplementos_PacksRowChanged(Me, New Cocina_Suplementos_PacksRowChangeEvent(CType(e.Row,Cocina_Suplementos_PacksRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent Cocina_Suplementos_PacksRowChanging(Me, New Cocina_Suplementos_PacksRowChangeEvent(CType(e.Row,Cocina_Suplementos_PacksRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent Cocina_Suplementos_PacksRowDeleted(Me, New Cocina_Suplementos_PacksRowChangeEvent(CType(e.Row,Cocina_Suplementos_PacksRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent Cocina_Suplementos_PacksRowDeleting(Me, New Cocina_Suplementos_PacksRowChangeEvent(CType(e.Row,Cocina_Suplementos_PacksRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCocina_Suplementos_PacksRow(ByVal row As Cocina_Suplementos_PacksRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -2701,14 +2053,6 @@ Partial Public Class DsCocina
             End Set
         End Property
 
-        Public Function GetCocina_NivelRows() As Cocina_NivelRow()
-            If (Me.Table.ChildRelations("Cabecera_Nivel") Is Nothing) Then
-                Return New Cocina_NivelRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Cabecera_Nivel")),Cocina_NivelRow())
-            End If
-        End Function
-
     End Class
 
     Public Class Cocina_CabeceraRowChangeEvent
@@ -2773,14 +2117,6 @@ Partial Public Class DsCocina
                 Me.SetParentRow(value, Me.Table.ParentRelations("Cabecera_Nivel"))
             End Set
         End Property
-
-        Public Function GetCocina_LineasRows() As Cocina_LineasRow()
-            If (Me.Table.ChildRelations("Nivel_Lineas") Is Nothing) Then
-                Return New Cocina_LineasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Nivel_Lineas")),Cocina_LineasRow())
-            End If
-        End Function
 
     End Class
 
@@ -2858,10 +2194,10 @@ Partial Public Class DsCocina
 
         Public Property UnidadesEnComanda() As Decimal
             Get
-                Return CType(Me(Me.tableCocina_Lineas.UnidadesEnComandaColumn),Decimal)
+                Return CType(Me("UnidadesEnComanda"),Decimal)
             End Get
             Set
-                Me(Me.tableCocina_Lineas.UnidadesEnComandaColumn) = value
+                Me("UnidadesEnComanda") = value
             End Set
         End Property
 
@@ -2901,39 +2237,21 @@ Partial Public Class DsCocina
             End Set
         End Property
 
-        Public Property Es_Principal() As Boolean
-            Get
-                Return CType(Me(Me.tableCocina_Lineas.Es_PrincipalColumn),Boolean)
-            End Get
-            Set
-                Me(Me.tableCocina_Lineas.Es_PrincipalColumn) = value
-            End Set
-        End Property
-
         Public Property EsCambioDeUnidades() As Boolean
             Get
-                Return CType(Me(Me.tableCocina_Lineas.EsCambioDeUnidadesColumn),Boolean)
+                Return CType(Me("EsCambioDeUnidades"),Boolean)
             End Get
             Set
-                Me(Me.tableCocina_Lineas.EsCambioDeUnidadesColumn) = value
+                Me("EsCambioDeUnidades") = value
             End Set
         End Property
 
         Public Property Destacar() As Boolean
             Get
-                Return CType(Me(Me.tableCocina_Lineas.DestacarColumn),Boolean)
+                Return CType(Me("Destacar"),Boolean)
             End Get
             Set
-                Me(Me.tableCocina_Lineas.DestacarColumn) = value
-            End Set
-        End Property
-
-        Public Property Linea_Cambio() As Decimal
-            Get
-                Return CType(Me(Me.tableCocina_Lineas.Linea_CambioColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableCocina_Lineas.Linea_CambioColumn) = value
+                Me("Destacar") = value
             End Set
         End Property
 
@@ -2955,89 +2273,6 @@ Partial Public Class DsCocina
             End Set
         End Property
 
-        Public Property Cocina_LineasRowParent() As Cocina_LineasRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("Lineas_Cambios")),Cocina_LineasRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("Lineas_Cambios"))
-            End Set
-        End Property
-
-        Public Function GetCocina_Comentarios_LineasRows() As Cocina_Comentarios_LineasRow()
-            If (Me.Table.ChildRelations("Lineas_Comentarios") Is Nothing) Then
-                Return New Cocina_Comentarios_LineasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Lineas_Comentarios")),Cocina_Comentarios_LineasRow())
-            End If
-        End Function
-
-        Public Function GetCocina_FastfoodRows() As Cocina_FastfoodRow()
-            If (Me.Table.ChildRelations("Lineas_Fastfood") Is Nothing) Then
-                Return New Cocina_FastfoodRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Lineas_Fastfood")),Cocina_FastfoodRow())
-            End If
-        End Function
-
-        Public Function GetCocina_SuplementosRows() As Cocina_SuplementosRow()
-            If (Me.Table.ChildRelations("Lineas_Suplementos") Is Nothing) Then
-                Return New Cocina_SuplementosRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Lineas_Suplementos")),Cocina_SuplementosRow())
-            End If
-        End Function
-
-        Public Function GetCocina_MenuRows() As Cocina_MenuRow()
-            If (Me.Table.ChildRelations("Lineas_Menu") Is Nothing) Then
-                Return New Cocina_MenuRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Lineas_Menu")),Cocina_MenuRow())
-            End If
-        End Function
-
-        Public Function GetCocina_LineasRows() As Cocina_LineasRow()
-            If (Me.Table.ChildRelations("Lineas_Cambios") Is Nothing) Then
-                Return New Cocina_LineasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Lineas_Cambios")),Cocina_LineasRow())
-            End If
-        End Function
-
-        Public Function GetCocina_PacksRows() As Cocina_PacksRow()
-            If (Me.Table.ChildRelations("Cocina_Lineas_Cocina_Packs") Is Nothing) Then
-                Return New Cocina_PacksRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Cocina_Lineas_Cocina_Packs")),Cocina_PacksRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class Cocina_LineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_LineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_LineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_LineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class Cocina_Comentarios_LineasRow
@@ -3106,32 +2341,6 @@ Partial Public Class DsCocina
 
     End Class
 
-    Public Class Cocina_Comentarios_LineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_Comentarios_LineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_Comentarios_LineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_Comentarios_LineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
     Partial Public Class Cocina_MenuRow
         Inherits Global.System.Data.DataRow
 
@@ -3189,10 +2398,10 @@ Partial Public Class DsCocina
 
         Public Property UnidadesEnComanda() As Decimal
             Get
-                Return CType(Me(Me.tableCocina_Menu.UnidadesEnComandaColumn),Decimal)
+                Return CType(Me("UnidadesEnComanda"),Decimal)
             End Get
             Set
-                Me(Me.tableCocina_Menu.UnidadesEnComandaColumn) = value
+                Me("UnidadesEnComanda") = value
             End Set
         End Property
 
@@ -3207,19 +2416,10 @@ Partial Public Class DsCocina
 
         Public Property EsCambioDeUnidades() As Boolean
             Get
-                Return CType(Me(Me.tableCocina_Menu.EsCambioDeUnidadesColumn),Boolean)
+                Return CType(Me("EsCambioDeUnidades"),Boolean)
             End Get
             Set
-                Me(Me.tableCocina_Menu.EsCambioDeUnidadesColumn) = value
-            End Set
-        End Property
-
-        Public Property Linea_Cambio() As Decimal
-            Get
-                Return CType(Me(Me.tableCocina_Menu.Linea_CambioColumn),Decimal)
-            End Get
-            Set
-                Me(Me.tableCocina_Menu.Linea_CambioColumn) = value
+                Me("EsCambioDeUnidades") = value
             End Set
         End Property
 
@@ -3232,57 +2432,6 @@ Partial Public Class DsCocina
             End Set
         End Property
 
-        Public Property Cocina_MenuRowParent() As Cocina_MenuRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("Menu_Cambios")),Cocina_MenuRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("Menu_Cambios"))
-            End Set
-        End Property
-
-        Public Function GetCocina_Comentarios_MenuRows() As Cocina_Comentarios_MenuRow()
-            If (Me.Table.ChildRelations("Menu_Comentarios") Is Nothing) Then
-                Return New Cocina_Comentarios_MenuRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Menu_Comentarios")),Cocina_Comentarios_MenuRow())
-            End If
-        End Function
-
-        Public Function GetCocina_MenuRows() As Cocina_MenuRow()
-            If (Me.Table.ChildRelations("Menu_Cambios") Is Nothing) Then
-                Return New Cocina_MenuRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Menu_Cambios")),Cocina_MenuRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class Cocina_MenuRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_MenuRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_MenuRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_MenuRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class Cocina_FastfoodRow
@@ -3342,10 +2491,10 @@ Partial Public Class DsCocina
 
         Public Property Destacar() As Boolean
             Get
-                Return CType(Me(Me.tableCocina_Fastfood.DestacarColumn),Boolean)
+                Return CType(Me("Destacar"),Boolean)
             End Get
             Set
-                Me(Me.tableCocina_Fastfood.DestacarColumn) = value
+                Me("Destacar") = value
             End Set
         End Property
 
@@ -3358,32 +2507,6 @@ Partial Public Class DsCocina
             End Set
         End Property
 
-    End Class
-
-    Public Class Cocina_FastfoodRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_FastfoodRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_FastfoodRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_FastfoodRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class Cocina_SuplementosRow
@@ -3450,40 +2573,6 @@ Partial Public Class DsCocina
             End Set
         End Property
 
-        Public Function GetCocina_Comentarios_SuplementosRows() As Cocina_Comentarios_SuplementosRow()
-            If (Me.Table.ChildRelations("Suplementos_Comentarios") Is Nothing) Then
-                Return New Cocina_Comentarios_SuplementosRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Suplementos_Comentarios")),Cocina_Comentarios_SuplementosRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class Cocina_SuplementosRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_SuplementosRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_SuplementosRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_SuplementosRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class Cocina_Comentarios_MenuRow
@@ -3570,32 +2659,6 @@ Partial Public Class DsCocina
 
     End Class
 
-    Public Class Cocina_Comentarios_MenuRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_Comentarios_MenuRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_Comentarios_MenuRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_Comentarios_MenuRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
     Partial Public Class Cocina_Comentarios_SuplementosRow
         Inherits Global.System.Data.DataRow
 
@@ -3671,32 +2734,6 @@ Partial Public Class DsCocina
 
     End Class
 
-    Public Class Cocina_Comentarios_SuplementosRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_Comentarios_SuplementosRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_Comentarios_SuplementosRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_Comentarios_SuplementosRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
     Partial Public Class Cocina_PacksRow
         Inherits Global.System.Data.DataRow
 
@@ -3754,10 +2791,10 @@ Partial Public Class DsCocina
 
         Public Property Destacar() As Boolean
             Get
-                Return CType(Me(Me.tableCocina_Packs.DestacarColumn),Boolean)
+                Return CType(Me("Destacar"),Boolean)
             End Get
             Set
-                Me(Me.tableCocina_Packs.DestacarColumn) = value
+                Me("Destacar") = value
             End Set
         End Property
 
@@ -3770,40 +2807,6 @@ Partial Public Class DsCocina
             End Set
         End Property
 
-        Public Function GetCocina_Suplementos_PacksRows() As Cocina_Suplementos_PacksRow()
-            If (Me.Table.ChildRelations("Cocina_Packs_Cocina_Suplementos_Packs") Is Nothing) Then
-                Return New Cocina_Suplementos_PacksRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Cocina_Packs_Cocina_Suplementos_Packs")),Cocina_Suplementos_PacksRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class Cocina_PacksRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_PacksRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_PacksRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_PacksRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class Cocina_Suplementos_PacksRow
@@ -3881,32 +2884,6 @@ Partial Public Class DsCocina
 
     End Class
 
-    Public Class Cocina_Suplementos_PacksRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As Cocina_Suplementos_PacksRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As Cocina_Suplementos_PacksRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As Cocina_Suplementos_PacksRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
 End Class
 
 Partial Public Class DsMonitorCocina
@@ -3979,106 +2956,19 @@ Partial Public Class DsMonitorCocina
         End If
     End Sub
 
-    Private Function ShouldSerializeLineasComentarios() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeLineasFastFood() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeLineasSuplementos() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeSuplementosComentarios() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeComandasLineas() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeComandaNiveles() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeCabeceraComanda() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeNivelPlatos() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeVistaResumen() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeLineasPack() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeSuplementosPack() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeLineasTraspasos() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeVistaResumenPlatosDetalle() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeAvisoDeComanda() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeAvisoDeLineaComanda() As Boolean
-        Return False
-    End Function
-
-    Public Delegate Sub LineasComentariosRowChangeEventHandler(ByVal sender As Object, ByVal e As LineasComentariosRowChangeEvent)
-
-    Public Delegate Sub LineasFastFoodRowChangeEventHandler(ByVal sender As Object, ByVal e As LineasFastFoodRowChangeEvent)
-
-    Public Delegate Sub LineasSuplementosRowChangeEventHandler(ByVal sender As Object, ByVal e As LineasSuplementosRowChangeEvent)
-
-    Public Delegate Sub SuplementosComentariosRowChangeEventHandler(ByVal sender As Object, ByVal e As SuplementosComentariosRowChangeEvent)
-
-    Public Delegate Sub ComandasLineasRowChangeEventHandler(ByVal sender As Object, ByVal e As ComandasLineasRowChangeEvent)
-
-    Public Delegate Sub ComandaNivelesRowChangeEventHandler(ByVal sender As Object, ByVal e As ComandaNivelesRowChangeEvent)
-
     Public Delegate Sub CabeceraComandaRowChangeEventHandler(ByVal sender As Object, ByVal e As CabeceraComandaRowChangeEvent)
 
     Public Delegate Sub NivelPlatosRowChangeEventHandler(ByVal sender As Object, ByVal e As NivelPlatosRowChangeEvent)
 
-    Public Delegate Sub VistaResumenRowChangeEventHandler(ByVal sender As Object, ByVal e As VistaResumenRowChangeEvent)
-
-    Public Delegate Sub LineasPackRowChangeEventHandler(ByVal sender As Object, ByVal e As LineasPackRowChangeEvent)
-
-    Public Delegate Sub SuplementosPackRowChangeEventHandler(ByVal sender As Object, ByVal e As SuplementosPackRowChangeEvent)
-
-    Public Delegate Sub LineasTraspasosRowChangeEventHandler(ByVal sender As Object, ByVal e As LineasTraspasosRowChangeEvent)
-
-    Public Delegate Sub VistaResumenPlatosDetalleRowChangeEventHandler(ByVal sender As Object, ByVal e As VistaResumenPlatosDetalleRowChangeEvent)
-
     Public Delegate Sub AvisoDeComandaRowChangeEventHandler(ByVal sender As Object, ByVal e As AvisoDeComandaRowChangeEvent)
-
-    Public Delegate Sub AvisoDeLineaComandaRowChangeEventHandler(ByVal sender As Object, ByVal e As AvisoDeLineaComandaRowChangeEvent)
 
     <Global.System.Serializable()>  _
     Partial Public Class LineasComentariosDataTable
         Inherits Global.System.Data.TypedTableBase(Of LineasComentariosRow)
 
         Private columnIdLineaComanda As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -4103,11 +2993,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdLineaComandaColumn() As Global.System.Data.DataColumn
@@ -4147,14 +3032,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event LineasComentariosRowChanging As LineasComentariosRowChangeEventHandler
-
-        Public Event LineasComentariosRowChanged As LineasComentariosRowChangeEventHandler
-
-        Public Event LineasComentariosRowDeleting As LineasComentariosRowChangeEventHandler
-
-        Public Event LineasComentariosRowDeleted As LineasComentariosRowChangeEventHandler
-
         Public Overloads Sub AddLineasComentariosRow(ByVal row As LineasComentariosRow)
             Me.Rows.Add(row)
         End Sub
@@ -4168,10 +3045,6 @@ Partial Public Class DsMonitorCocina
             rowLineasComentariosRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowLineasComentariosRow)
             Return rowLineasComentariosRow
-        End Function
-
-        Public Function FindByIdLineaComandaLinea(ByVal IdLineaComanda As Integer, ByVal Linea As Decimal) As LineasComentariosRow
-            Return CType(Me.Rows.Find(New Object() {IdLineaComanda, Linea}),LineasComentariosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -4219,30 +3092,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(LineasComentariosRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent LineasComentariosRowChanged(Me, New LineasComentariosRowChangeEvent(CType(e.Row,LineasComentariosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent LineasComentariosRowChanging(Me, New LineasComentariosRowChangeEvent(CType(e.Row,LineasComentariosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent LineasComentariosRowDeleted(Me, New LineasComentariosRowChangeEvent(CType(e.Row,LineasComentariosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent LineasComentariosRowDeleting(Me, New LineasComentariosRowChangeEvent(CType(e.Row,LineasComentariosRow), e.Action))
-        End Sub
-
-        Public Sub RemoveLineasComentariosRow(ByVal row As LineasComentariosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -4250,14 +3099,9 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of LineasFastFoodRow)
 
         Private columnIdLineaComanda As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnDestacar As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -4281,11 +3125,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdLineaComandaColumn() As Global.System.Data.DataColumn
@@ -4312,12 +3151,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property DestacarColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDestacar
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -4330,14 +3163,6 @@ Partial Public Class DsMonitorCocina
                 Return CType(Me.Rows(index),LineasFastFoodRow)
             End Get
         End Property
-
-        Public Event LineasFastFoodRowChanging As LineasFastFoodRowChangeEventHandler
-
-        Public Event LineasFastFoodRowChanged As LineasFastFoodRowChangeEventHandler
-
-        Public Event LineasFastFoodRowDeleting As LineasFastFoodRowChangeEventHandler
-
-        Public Event LineasFastFoodRowDeleted As LineasFastFoodRowChangeEventHandler
 
         Public Overloads Sub AddLineasFastFoodRow(ByVal row As LineasFastFoodRow)
             Me.Rows.Add(row)
@@ -4352,10 +3177,6 @@ Partial Public Class DsMonitorCocina
             rowLineasFastFoodRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowLineasFastFoodRow)
             Return rowLineasFastFoodRow
-        End Function
-
-        Public Function FindByIdLineaComandaLinea(ByVal IdLineaComanda As Integer, ByVal Linea As Decimal) As LineasFastFoodRow
-            Return CType(Me.Rows.Find(New Object() {IdLineaComanda, Linea}),LineasFastFoodRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -4373,7 +3194,6 @@ Partial Public Class DsMonitorCocina
             Me.columnLinea = MyBase.Columns("Linea")
             Me.columnUnidades = MyBase.Columns("Unidades")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnDestacar = MyBase.Columns("Destacar")
         End Sub
 
         Private Sub InitClass()
@@ -4385,14 +3205,13 @@ Partial Public Class DsMonitorCocina
             MyBase.Columns.Add(Me.columnUnidades)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnDestacar = New Global.System.Data.DataColumn("Destacar", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDestacar)
+            MyBase.Columns.Add("Destacar", GetType(Boolean))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdLineaComanda, Me.columnLinea}, True))
             Me.columnIdLineaComanda.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnDestacar.AllowDBNull = False
+            MyBase.Columns("Destacar").AllowDBNull = False
         End Sub
 
         Public Function NewLineasFastFoodRow() As LineasFastFoodRow
@@ -4407,30 +3226,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(LineasFastFoodRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent LineasFastFoodRowChanged(Me, New LineasFastFoodRowChangeEvent(CType(e.Row,LineasFastFoodRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent LineasFastFoodRowChanging(Me, New LineasFastFoodRowChangeEvent(CType(e.Row,LineasFastFoodRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent LineasFastFoodRowDeleted(Me, New LineasFastFoodRowChangeEvent(CType(e.Row,LineasFastFoodRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent LineasFastFoodRowDeleting(Me, New LineasFastFoodRowChangeEvent(CType(e.Row,LineasFastFoodRow), e.Action))
-        End Sub
-
-        Public Sub RemoveLineasFastFoodRow(ByVal row As LineasFastFoodRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -4438,11 +3233,8 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of LineasSuplementosRow)
 
         Private columnIdLineaComanda As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -4467,11 +3259,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdLineaComandaColumn() As Global.System.Data.DataColumn
@@ -4511,14 +3298,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event LineasSuplementosRowChanging As LineasSuplementosRowChangeEventHandler
-
-        Public Event LineasSuplementosRowChanged As LineasSuplementosRowChangeEventHandler
-
-        Public Event LineasSuplementosRowDeleting As LineasSuplementosRowChangeEventHandler
-
-        Public Event LineasSuplementosRowDeleted As LineasSuplementosRowChangeEventHandler
-
         Public Overloads Sub AddLineasSuplementosRow(ByVal row As LineasSuplementosRow)
             Me.Rows.Add(row)
         End Sub
@@ -4532,10 +3311,6 @@ Partial Public Class DsMonitorCocina
             rowLineasSuplementosRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowLineasSuplementosRow)
             Return rowLineasSuplementosRow
-        End Function
-
-        Public Function FindByIdLineaComandaLinea(ByVal IdLineaComanda As Integer, ByVal Linea As Decimal) As LineasSuplementosRow
-            Return CType(Me.Rows.Find(New Object() {IdLineaComanda, Linea}),LineasSuplementosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -4583,30 +3358,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(LineasSuplementosRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent LineasSuplementosRowChanged(Me, New LineasSuplementosRowChangeEvent(CType(e.Row,LineasSuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent LineasSuplementosRowChanging(Me, New LineasSuplementosRowChangeEvent(CType(e.Row,LineasSuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent LineasSuplementosRowDeleted(Me, New LineasSuplementosRowChangeEvent(CType(e.Row,LineasSuplementosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent LineasSuplementosRowDeleting(Me, New LineasSuplementosRowChangeEvent(CType(e.Row,LineasSuplementosRow), e.Action))
-        End Sub
-
-        Public Sub RemoveLineasSuplementosRow(ByVal row As LineasSuplementosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -4614,13 +3365,9 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of SuplementosComentariosRow)
 
         Private columnIdLineaComanda As Global.System.Data.DataColumn
-
         Private columnLinea_Suplemento As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -4645,11 +3392,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdLineaComandaColumn() As Global.System.Data.DataColumn
@@ -4695,14 +3437,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event SuplementosComentariosRowChanging As SuplementosComentariosRowChangeEventHandler
-
-        Public Event SuplementosComentariosRowChanged As SuplementosComentariosRowChangeEventHandler
-
-        Public Event SuplementosComentariosRowDeleting As SuplementosComentariosRowChangeEventHandler
-
-        Public Event SuplementosComentariosRowDeleted As SuplementosComentariosRowChangeEventHandler
-
         Public Overloads Sub AddSuplementosComentariosRow(ByVal row As SuplementosComentariosRow)
             Me.Rows.Add(row)
         End Sub
@@ -4713,10 +3447,6 @@ Partial Public Class DsMonitorCocina
             rowSuplementosComentariosRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowSuplementosComentariosRow)
             Return rowSuplementosComentariosRow
-        End Function
-
-        Public Function FindByIdLineaComandaLinea_SuplementoLinea(ByVal IdLineaComanda As Integer, ByVal Linea_Suplemento As Decimal, ByVal Linea As Decimal) As SuplementosComentariosRow
-            Return CType(Me.Rows.Find(New Object() {IdLineaComanda, Linea_Suplemento, Linea}),SuplementosComentariosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -4768,30 +3498,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(SuplementosComentariosRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent SuplementosComentariosRowChanged(Me, New SuplementosComentariosRowChangeEvent(CType(e.Row,SuplementosComentariosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent SuplementosComentariosRowChanging(Me, New SuplementosComentariosRowChangeEvent(CType(e.Row,SuplementosComentariosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent SuplementosComentariosRowDeleted(Me, New SuplementosComentariosRowChangeEvent(CType(e.Row,SuplementosComentariosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent SuplementosComentariosRowDeleting(Me, New SuplementosComentariosRowChangeEvent(CType(e.Row,SuplementosComentariosRow), e.Action))
-        End Sub
-
-        Public Sub RemoveSuplementosComentariosRow(ByVal row As SuplementosComentariosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -4799,38 +3505,13 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of ComandasLineasRow)
 
         Private columnIdLinea As Global.System.Data.DataColumn
-
         Private columnTerminal As Global.System.Data.DataColumn
-
         Private columnNum_Comanda As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
-        Private columnLineaMenu As Global.System.Data.DataColumn
-
-        Private columnNumCambio As Global.System.Data.DataColumn
-
         Private columnNivel As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnPasado As Global.System.Data.DataColumn
-
         Private columnAnulado As Global.System.Data.DataColumn
-
-        Private columnHoraAlta As Global.System.Data.DataColumn
-
-        Private columnMinutosDesdeAltaHastaPasado As Global.System.Data.DataColumn
-
-        Private columnIdLineaSubstituta As Global.System.Data.DataColumn
-
-        Private columnNumImpresion As Global.System.Data.DataColumn
-
-        Private columnEstadoLinea As Global.System.Data.DataColumn
-
-        Private columnNivel_LineaSustituta As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -4854,11 +3535,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdLineaColumn() As Global.System.Data.DataColumn
@@ -4885,18 +3561,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property LineaMenuColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineaMenu
-            End Get
-        End Property
-
-        Public ReadOnly Property NumCambioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumCambio
-            End Get
-        End Property
-
         Public ReadOnly Property NivelColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnNivel
@@ -4915,51 +3579,9 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property PasadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPasado
-            End Get
-        End Property
-
         Public ReadOnly Property AnuladoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnAnulado
-            End Get
-        End Property
-
-        Public ReadOnly Property HoraAltaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHoraAlta
-            End Get
-        End Property
-
-        Public ReadOnly Property MinutosDesdeAltaHastaPasadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMinutosDesdeAltaHastaPasado
-            End Get
-        End Property
-
-        Public ReadOnly Property IdLineaSubstitutaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdLineaSubstituta
-            End Get
-        End Property
-
-        Public ReadOnly Property NumImpresionColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumImpresion
-            End Get
-        End Property
-
-        Public ReadOnly Property EstadoLineaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEstadoLinea
-            End Get
-        End Property
-
-        Public ReadOnly Property Nivel_LineaSustitutaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNivel_LineaSustituta
             End Get
         End Property
 
@@ -4975,14 +3597,6 @@ Partial Public Class DsMonitorCocina
                 Return CType(Me.Rows(index),ComandasLineasRow)
             End Get
         End Property
-
-        Public Event ComandasLineasRowChanging As ComandasLineasRowChangeEventHandler
-
-        Public Event ComandasLineasRowChanged As ComandasLineasRowChangeEventHandler
-
-        Public Event ComandasLineasRowDeleting As ComandasLineasRowChangeEventHandler
-
-        Public Event ComandasLineasRowDeleted As ComandasLineasRowChangeEventHandler
 
         Public Overloads Sub AddComandasLineasRow(ByVal row As ComandasLineasRow)
             Me.Rows.Add(row)
@@ -5015,19 +3629,10 @@ Partial Public Class DsMonitorCocina
             Me.columnTerminal = MyBase.Columns("Terminal")
             Me.columnNum_Comanda = MyBase.Columns("Num_Comanda")
             Me.columnLinea = MyBase.Columns("Linea")
-            Me.columnLineaMenu = MyBase.Columns("LineaMenu")
-            Me.columnNumCambio = MyBase.Columns("NumCambio")
             Me.columnNivel = MyBase.Columns("Nivel")
             Me.columnUnidades = MyBase.Columns("Unidades")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnPasado = MyBase.Columns("Pasado")
             Me.columnAnulado = MyBase.Columns("Anulado")
-            Me.columnHoraAlta = MyBase.Columns("HoraAlta")
-            Me.columnMinutosDesdeAltaHastaPasado = MyBase.Columns("MinutosDesdeAltaHastaPasado")
-            Me.columnIdLineaSubstituta = MyBase.Columns("IdLineaSubstituta")
-            Me.columnNumImpresion = MyBase.Columns("NumImpresion")
-            Me.columnEstadoLinea = MyBase.Columns("EstadoLinea")
-            Me.columnNivel_LineaSustituta = MyBase.Columns("Nivel_LineaSustituta")
         End Sub
 
         Private Sub InitClass()
@@ -5039,32 +3644,23 @@ Partial Public Class DsMonitorCocina
             MyBase.Columns.Add(Me.columnNum_Comanda)
             Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea)
-            Me.columnLineaMenu = New Global.System.Data.DataColumn("LineaMenu", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineaMenu)
-            Me.columnNumCambio = New Global.System.Data.DataColumn("NumCambio", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumCambio)
+            MyBase.Columns.Add("LineaMenu", GetType(Decimal))
+            MyBase.Columns.Add("NumCambio", GetType(Integer))
             Me.columnNivel = New Global.System.Data.DataColumn("Nivel", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNivel)
             Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUnidades)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnPasado = New Global.System.Data.DataColumn("Pasado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPasado)
+            MyBase.Columns.Add("Pasado", GetType(Boolean))
             Me.columnAnulado = New Global.System.Data.DataColumn("Anulado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAnulado)
-            Me.columnHoraAlta = New Global.System.Data.DataColumn("HoraAlta", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHoraAlta)
-            Me.columnMinutosDesdeAltaHastaPasado = New Global.System.Data.DataColumn("MinutosDesdeAltaHastaPasado", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMinutosDesdeAltaHastaPasado)
-            Me.columnIdLineaSubstituta = New Global.System.Data.DataColumn("IdLineaSubstituta", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIdLineaSubstituta)
-            Me.columnNumImpresion = New Global.System.Data.DataColumn("NumImpresion", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumImpresion)
-            Me.columnEstadoLinea = New Global.System.Data.DataColumn("EstadoLinea", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEstadoLinea)
-            Me.columnNivel_LineaSustituta = New Global.System.Data.DataColumn("Nivel_LineaSustituta", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNivel_LineaSustituta)
+            MyBase.Columns.Add("HoraAlta", GetType(Date))
+            MyBase.Columns.Add("MinutosDesdeAltaHastaPasado", GetType(Short))
+            MyBase.Columns.Add("IdLineaSubstituta", GetType(Integer))
+            MyBase.Columns.Add("NumImpresion", GetType(Short))
+            MyBase.Columns.Add("EstadoLinea", GetType(Short))
+            MyBase.Columns.Add("Nivel_LineaSustituta", GetType(Byte))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdLinea}, True))
             Me.columnIdLinea.AutoIncrement = True
             Me.columnIdLinea.AutoIncrementSeed = 1
@@ -5073,19 +3669,19 @@ Partial Public Class DsMonitorCocina
             Me.columnTerminal.AllowDBNull = False
             Me.columnNum_Comanda.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
-            Me.columnLineaMenu.AllowDBNull = False
-            Me.columnNumCambio.AllowDBNull = False
+            MyBase.Columns("LineaMenu").AllowDBNull = False
+            MyBase.Columns("NumCambio").AllowDBNull = False
             Me.columnNivel.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnPasado.AllowDBNull = False
+            MyBase.Columns("Pasado").AllowDBNull = False
             Me.columnAnulado.AllowDBNull = False
-            Me.columnHoraAlta.AllowDBNull = False
-            Me.columnMinutosDesdeAltaHastaPasado.AllowDBNull = False
-            Me.columnIdLineaSubstituta.AllowDBNull = False
-            Me.columnNumImpresion.AllowDBNull = False
-            Me.columnEstadoLinea.AllowDBNull = False
-            Me.columnNivel_LineaSustituta.AllowDBNull = False
+            MyBase.Columns("HoraAlta").AllowDBNull = False
+            MyBase.Columns("MinutosDesdeAltaHastaPasado").AllowDBNull = False
+            MyBase.Columns("IdLineaSubstituta").AllowDBNull = False
+            MyBase.Columns("NumImpresion").AllowDBNull = False
+            MyBase.Columns("EstadoLinea").AllowDBNull = False
+            MyBase.Columns("Nivel_LineaSustituta").AllowDBNull = False
         End Sub
 
         Public Function NewComandasLineasRow() As ComandasLineasRow
@@ -5100,30 +3696,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(ComandasLineasRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ComandasLineasRowChanged(Me, New ComandasLineasRowChangeEvent(CType(e.Row,ComandasLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ComandasLineasRowChanging(Me, New ComandasLineasRowChangeEvent(CType(e.Row,ComandasLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ComandasLineasRowDeleted(Me, New ComandasLineasRowChangeEvent(CType(e.Row,ComandasLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ComandasLineasRowDeleting(Me, New ComandasLineasRowChangeEvent(CType(e.Row,ComandasLineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveComandasLineasRow(ByVal row As ComandasLineasRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -5131,9 +3703,7 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of ComandaNivelesRow)
 
         Private columnTerminal As Global.System.Data.DataColumn
-
         Private columnNumComanda As Global.System.Data.DataColumn
-
         Private columnNivel As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -5158,11 +3728,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
@@ -5195,14 +3760,6 @@ Partial Public Class DsMonitorCocina
                 Return CType(Me.Rows(index),ComandaNivelesRow)
             End Get
         End Property
-
-        Public Event ComandaNivelesRowChanging As ComandaNivelesRowChangeEventHandler
-
-        Public Event ComandaNivelesRowChanged As ComandaNivelesRowChangeEventHandler
-
-        Public Event ComandaNivelesRowDeleting As ComandaNivelesRowChangeEventHandler
-
-        Public Event ComandaNivelesRowDeleted As ComandaNivelesRowChangeEventHandler
 
         Public Overloads Sub AddComandaNivelesRow(ByVal row As ComandaNivelesRow)
             Me.Rows.Add(row)
@@ -5252,10 +3809,6 @@ Partial Public Class DsMonitorCocina
             Me.columnNivel.AllowDBNull = False
         End Sub
 
-        Public Function NewComandaNivelesRow() As ComandaNivelesRow
-            Return CType(Me.NewRow,ComandaNivelesRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ComandaNivelesRow(builder)
         End Function
@@ -5264,34 +3817,11 @@ Partial Public Class DsMonitorCocina
             Return GetType(ComandaNivelesRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ComandaNivelesRowChanged(Me, New ComandaNivelesRowChangeEvent(CType(e.Row,ComandaNivelesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ComandaNivelesRowChanging(Me, New ComandaNivelesRowChangeEvent(CType(e.Row,ComandaNivelesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ComandaNivelesRowDeleted(Me, New ComandaNivelesRowChangeEvent(CType(e.Row,ComandaNivelesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ComandaNivelesRowDeleting(Me, New ComandaNivelesRowChangeEvent(CType(e.Row,ComandaNivelesRow), e.Action))
-        End Sub
-
-        Public Sub RemoveComandaNivelesRow(ByVal row As ComandaNivelesRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     Partial Public Class CabeceraComandaDataTable
         Inherits Global.System.Data.TypedTableBase(Of CabeceraComandaRow)
+
 
         Public Sub New()
             MyBase.New
@@ -5315,11 +3845,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
@@ -5449,12 +3974,6 @@ Partial Public Class DsMonitorCocina
             Return CType(Me.Rows.Find(New Object() {Terminal, Num_Comanda}),CabeceraComandaRow)
         End Function
 
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As CabeceraComandaDataTable = CType(MyBase.Clone,CabeceraComandaDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New CabeceraComandaDataTable()
         End Function
@@ -5463,6 +3982,7 @@ Partial Public Class DsMonitorCocina
 
     Partial Public Class NivelPlatosDataTable
         Inherits Global.System.Data.TypedTableBase(Of NivelPlatosRow)
+
 
         Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
             MyBase.OnRowDeleted(e)
@@ -5474,10 +3994,6 @@ Partial Public Class DsMonitorCocina
             RaiseEvent NivelPlatosRowDeleting(Me, New NivelPlatosRowChangeEvent(CType(e.Row,NivelPlatosRow), e.Action))
         End Sub
 
-        Public Sub RemoveNivelPlatosRow(ByVal row As NivelPlatosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -5485,7 +4001,6 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of VistaResumenRow)
 
         Private columnDescripcion As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -5510,11 +4025,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
@@ -5542,30 +4052,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event VistaResumenRowChanging As VistaResumenRowChangeEventHandler
-
-        Public Event VistaResumenRowChanged As VistaResumenRowChangeEventHandler
-
-        Public Event VistaResumenRowDeleting As VistaResumenRowChangeEventHandler
-
-        Public Event VistaResumenRowDeleted As VistaResumenRowChangeEventHandler
-
-        Public Overloads Sub AddVistaResumenRow(ByVal row As VistaResumenRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddVistaResumenRow(ByVal Descripcion As String, ByVal Unidades As Decimal) As VistaResumenRow
-            Dim rowVistaResumenRow As VistaResumenRow = CType(Me.NewRow,VistaResumenRow)
-            Dim columnValuesArray() As Object = New Object() {Descripcion, Unidades}
-            rowVistaResumenRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowVistaResumenRow)
-            Return rowVistaResumenRow
-        End Function
-
-        Public Function FindByDescripcion(ByVal Descripcion As String) As VistaResumenRow
-            Return CType(Me.Rows.Find(New Object() {Descripcion}),VistaResumenRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VistaResumenDataTable = CType(MyBase.Clone,VistaResumenDataTable)
             cln.InitVars
@@ -5591,10 +4077,6 @@ Partial Public Class DsMonitorCocina
             Me.columnUnidades.AllowDBNull = False
         End Sub
 
-        Public Function NewVistaResumenRow() As VistaResumenRow
-            Return CType(Me.NewRow,VistaResumenRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New VistaResumenRow(builder)
         End Function
@@ -5603,30 +4085,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(VistaResumenRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent VistaResumenRowChanged(Me, New VistaResumenRowChangeEvent(CType(e.Row,VistaResumenRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent VistaResumenRowChanging(Me, New VistaResumenRowChangeEvent(CType(e.Row,VistaResumenRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent VistaResumenRowDeleted(Me, New VistaResumenRowChangeEvent(CType(e.Row,VistaResumenRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent VistaResumenRowDeleting(Me, New VistaResumenRowChangeEvent(CType(e.Row,VistaResumenRow), e.Action))
-        End Sub
-
-        Public Sub RemoveVistaResumenRow(ByVal row As VistaResumenRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -5634,11 +4092,8 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of LineasPackRow)
 
         Private columnIdLineaComanda As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -5663,11 +4118,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdLineaComandaColumn() As Global.System.Data.DataColumn
@@ -5707,14 +4157,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event LineasPackRowChanging As LineasPackRowChangeEventHandler
-
-        Public Event LineasPackRowChanged As LineasPackRowChangeEventHandler
-
-        Public Event LineasPackRowDeleting As LineasPackRowChangeEventHandler
-
-        Public Event LineasPackRowDeleted As LineasPackRowChangeEventHandler
-
         Public Overloads Sub AddLineasPackRow(ByVal row As LineasPackRow)
             Me.Rows.Add(row)
         End Sub
@@ -5728,10 +4170,6 @@ Partial Public Class DsMonitorCocina
             rowLineasPackRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowLineasPackRow)
             Return rowLineasPackRow
-        End Function
-
-        Public Function FindByIdLineaComandaLinea(ByVal IdLineaComanda As Integer, ByVal Linea As Decimal) As LineasPackRow
-            Return CType(Me.Rows.Find(New Object() {IdLineaComanda, Linea}),LineasPackRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -5779,30 +4217,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(LineasPackRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent LineasPackRowChanged(Me, New LineasPackRowChangeEvent(CType(e.Row,LineasPackRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent LineasPackRowChanging(Me, New LineasPackRowChangeEvent(CType(e.Row,LineasPackRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent LineasPackRowDeleted(Me, New LineasPackRowChangeEvent(CType(e.Row,LineasPackRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent LineasPackRowDeleting(Me, New LineasPackRowChangeEvent(CType(e.Row,LineasPackRow), e.Action))
-        End Sub
-
-        Public Sub RemoveLineasPackRow(ByVal row As LineasPackRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -5810,13 +4224,9 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of SuplementosPackRow)
 
         Private columnIdLineaComanda As Global.System.Data.DataColumn
-
         Private columnLinea_Pack As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -5841,11 +4251,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdLineaComandaColumn() As Global.System.Data.DataColumn
@@ -5891,14 +4296,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event SuplementosPackRowChanging As SuplementosPackRowChangeEventHandler
-
-        Public Event SuplementosPackRowChanged As SuplementosPackRowChangeEventHandler
-
-        Public Event SuplementosPackRowDeleting As SuplementosPackRowChangeEventHandler
-
-        Public Event SuplementosPackRowDeleted As SuplementosPackRowChangeEventHandler
-
         Public Overloads Sub AddSuplementosPackRow(ByVal row As SuplementosPackRow)
             Me.Rows.Add(row)
         End Sub
@@ -5909,10 +4306,6 @@ Partial Public Class DsMonitorCocina
             rowSuplementosPackRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowSuplementosPackRow)
             Return rowSuplementosPackRow
-        End Function
-
-        Public Function FindByIdLineaComandaLinea_PackLinea(ByVal IdLineaComanda As Integer, ByVal Linea_Pack As Decimal, ByVal Linea As Decimal) As SuplementosPackRow
-            Return CType(Me.Rows.Find(New Object() {IdLineaComanda, Linea_Pack, Linea}),SuplementosPackRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -5964,30 +4357,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(SuplementosPackRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent SuplementosPackRowChanged(Me, New SuplementosPackRowChangeEvent(CType(e.Row,SuplementosPackRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent SuplementosPackRowChanging(Me, New SuplementosPackRowChangeEvent(CType(e.Row,SuplementosPackRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent SuplementosPackRowDeleted(Me, New SuplementosPackRowChangeEvent(CType(e.Row,SuplementosPackRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent SuplementosPackRowDeleting(Me, New SuplementosPackRowChangeEvent(CType(e.Row,SuplementosPackRow), e.Action))
-        End Sub
-
-        Public Sub RemoveSuplementosPackRow(ByVal row As SuplementosPackRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -5995,17 +4364,8 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of LineasTraspasosRow)
 
         Private columnIdLineaComanda As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
-        Private columnNumReferenciaMesa As Global.System.Data.DataColumn
-
-        Private columnNumSalon As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnNumeroComandaCocina As Global.System.Data.DataColumn
-
         Private columnTipoMovimiento As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -6032,11 +4392,6 @@ Partial Public Class DsMonitorCocina
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property IdLineaComandaColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnIdLineaComanda
@@ -6049,27 +4404,9 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property NumReferenciaMesaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumReferenciaMesa
-            End Get
-        End Property
-
-        Public ReadOnly Property NumSalonColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumSalon
-            End Get
-        End Property
-
         Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnDescripcion
-            End Get
-        End Property
-
-        Public ReadOnly Property NumeroComandaCocinaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumeroComandaCocina
             End Get
         End Property
 
@@ -6092,14 +4429,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event LineasTraspasosRowChanging As LineasTraspasosRowChangeEventHandler
-
-        Public Event LineasTraspasosRowChanged As LineasTraspasosRowChangeEventHandler
-
-        Public Event LineasTraspasosRowDeleting As LineasTraspasosRowChangeEventHandler
-
-        Public Event LineasTraspasosRowDeleted As LineasTraspasosRowChangeEventHandler
-
         Public Overloads Sub AddLineasTraspasosRow(ByVal row As LineasTraspasosRow)
             Me.Rows.Add(row)
         End Sub
@@ -6115,10 +4444,6 @@ Partial Public Class DsMonitorCocina
             Return rowLineasTraspasosRow
         End Function
 
-        Public Function FindByIdLineaComandaLinea(ByVal IdLineaComanda As Integer, ByVal Linea As Integer) As LineasTraspasosRow
-            Return CType(Me.Rows.Find(New Object() {IdLineaComanda, Linea}),LineasTraspasosRow)
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As LineasTraspasosDataTable = CType(MyBase.Clone,LineasTraspasosDataTable)
             cln.InitVars
@@ -6132,10 +4457,7 @@ Partial Public Class DsMonitorCocina
         Friend Sub InitVars()
             Me.columnIdLineaComanda = MyBase.Columns("IdLineaComanda")
             Me.columnLinea = MyBase.Columns("Linea")
-            Me.columnNumReferenciaMesa = MyBase.Columns("NumReferenciaMesa")
-            Me.columnNumSalon = MyBase.Columns("NumSalon")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnNumeroComandaCocina = MyBase.Columns("NumeroComandaCocina")
             Me.columnTipoMovimiento = MyBase.Columns("TipoMovimiento")
         End Sub
 
@@ -6144,23 +4466,20 @@ Partial Public Class DsMonitorCocina
             MyBase.Columns.Add(Me.columnIdLineaComanda)
             Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea)
-            Me.columnNumReferenciaMesa = New Global.System.Data.DataColumn("NumReferenciaMesa", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumReferenciaMesa)
-            Me.columnNumSalon = New Global.System.Data.DataColumn("NumSalon", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumSalon)
+            MyBase.Columns.Add("NumReferenciaMesa", GetType(Integer))
+            MyBase.Columns.Add("NumSalon", GetType(Integer))
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnNumeroComandaCocina = New Global.System.Data.DataColumn("NumeroComandaCocina", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumeroComandaCocina)
+            MyBase.Columns.Add("NumeroComandaCocina", GetType(Integer))
             Me.columnTipoMovimiento = New Global.System.Data.DataColumn("TipoMovimiento", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipoMovimiento)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdLineaComanda, Me.columnLinea}, True))
             Me.columnIdLineaComanda.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
-            Me.columnNumReferenciaMesa.AllowDBNull = False
-            Me.columnNumSalon.AllowDBNull = False
+            MyBase.Columns("NumReferenciaMesa").AllowDBNull = False
+            MyBase.Columns("NumSalon").AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnNumeroComandaCocina.AllowDBNull = False
+            MyBase.Columns("NumeroComandaCocina").AllowDBNull = False
             Me.columnTipoMovimiento.AllowDBNull = False
         End Sub
 
@@ -6176,30 +4495,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(LineasTraspasosRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent LineasTraspasosRowChanged(Me, New LineasTraspasosRowChangeEvent(CType(e.Row,LineasTraspasosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent LineasTraspasosRowChanging(Me, New LineasTraspasosRowChangeEvent(CType(e.Row,LineasTraspasosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent LineasTraspasosRowDeleted(Me, New LineasTraspasosRowChangeEvent(CType(e.Row,LineasTraspasosRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent LineasTraspasosRowDeleting(Me, New LineasTraspasosRowChangeEvent(CType(e.Row,LineasTraspasosRow), e.Action))
-        End Sub
-
-        Public Sub RemoveLineasTraspasosRow(ByVal row As LineasTraspasosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -6207,7 +4502,6 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of VistaResumenPlatosDetalleRow)
 
         Private columnDescripcion As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -6232,11 +4526,6 @@ Partial Public Class DsMonitorCocina
             End If
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
@@ -6264,26 +4553,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event VistaResumenPlatosDetalleRowChanging As VistaResumenPlatosDetalleRowChangeEventHandler
-
-        Public Event VistaResumenPlatosDetalleRowChanged As VistaResumenPlatosDetalleRowChangeEventHandler
-
-        Public Event VistaResumenPlatosDetalleRowDeleting As VistaResumenPlatosDetalleRowChangeEventHandler
-
-        Public Event VistaResumenPlatosDetalleRowDeleted As VistaResumenPlatosDetalleRowChangeEventHandler
-
-        Public Overloads Sub AddVistaResumenPlatosDetalleRow(ByVal row As VistaResumenPlatosDetalleRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddVistaResumenPlatosDetalleRow(ByVal Descripcion As String, ByVal Unidades As Decimal) As VistaResumenPlatosDetalleRow
-            Dim rowVistaResumenPlatosDetalleRow As VistaResumenPlatosDetalleRow = CType(Me.NewRow,VistaResumenPlatosDetalleRow)
-            Dim columnValuesArray() As Object = New Object() {Descripcion, Unidades}
-            rowVistaResumenPlatosDetalleRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowVistaResumenPlatosDetalleRow)
-            Return rowVistaResumenPlatosDetalleRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VistaResumenPlatosDetalleDataTable = CType(MyBase.Clone,VistaResumenPlatosDetalleDataTable)
             cln.InitVars
@@ -6308,10 +4577,6 @@ Partial Public Class DsMonitorCocina
             Me.columnUnidades.AllowDBNull = False
         End Sub
 
-        Public Function NewVistaResumenPlatosDetalleRow() As VistaResumenPlatosDetalleRow
-            Return CType(Me.NewRow,VistaResumenPlatosDetalleRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New VistaResumenPlatosDetalleRow(builder)
         End Function
@@ -6320,30 +4585,6 @@ Partial Public Class DsMonitorCocina
             Return GetType(VistaResumenPlatosDetalleRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent VistaResumenPlatosDetalleRowChanged(Me, New VistaResumenPlatosDetalleRowChangeEvent(CType(e.Row,VistaResumenPlatosDetalleRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent VistaResumenPlatosDetalleRowChanging(Me, New VistaResumenPlatosDetalleRowChangeEvent(CType(e.Row,VistaResumenPlatosDetalleRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent VistaResumenPlatosDetalleRowDeleted(Me, New VistaResumenPlatosDetalleRowChangeEvent(CType(e.Row,VistaResumenPlatosDetalleRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent VistaResumenPlatosDetalleRowDeleting(Me, New VistaResumenPlatosDetalleRowChangeEvent(CType(e.Row,VistaResumenPlatosDetalleRow), e.Action))
-        End Sub
-
-        Public Sub RemoveVistaResumenPlatosDetalleRow(ByVal row As VistaResumenPlatosDetalleRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -6351,29 +4592,11 @@ Partial Public Class DsMonitorCocina
         Inherits Global.System.Data.TypedTableBase(Of AvisoDeComandaRow)
 
         Private columnid As Global.System.Data.DataColumn
-
         Private columnTerminal As Global.System.Data.DataColumn
-
-        Private columnNumComanda As Global.System.Data.DataColumn
-
         Private columnSalon_Barra As Global.System.Data.DataColumn
-
-        Private columnNumeroReferencia As Global.System.Data.DataColumn
-
         Private columnTipo As Global.System.Data.DataColumn
-
-        Private columnDescripcionTipo As Global.System.Data.DataColumn
-
-        Private columnNombreSalon As Global.System.Data.DataColumn
-
         Private columnCodEmpleado As Global.System.Data.DataColumn
-
-        Private columnNombreEmpleado As Global.System.Data.DataColumn
-
-        Private columnHoraAlta As Global.System.Data.DataColumn
-
         Private columnMensaje As Global.System.Data.DataColumn
-
         Private columnLeido As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -6400,11 +4623,6 @@ Partial Public Class DsMonitorCocina
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property idColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnid
@@ -6417,21 +4635,9 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property NumComandaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumComanda
-            End Get
-        End Property
-
         Public ReadOnly Property Salon_BarraColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSalon_Barra
-            End Get
-        End Property
-
-        Public ReadOnly Property NumeroReferenciaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumeroReferencia
             End Get
         End Property
 
@@ -6441,33 +4647,9 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public ReadOnly Property DescripcionTipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDescripcionTipo
-            End Get
-        End Property
-
-        Public ReadOnly Property NombreSalonColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNombreSalon
-            End Get
-        End Property
-
         Public ReadOnly Property CodEmpleadoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCodEmpleado
-            End Get
-        End Property
-
-        Public ReadOnly Property NombreEmpleadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNombreEmpleado
-            End Get
-        End Property
-
-        Public ReadOnly Property HoraAltaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHoraAlta
             End Get
         End Property
 
@@ -6496,13 +4678,7 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event AvisoDeComandaRowChanging As AvisoDeComandaRowChangeEventHandler
-
         Public Event AvisoDeComandaRowChanged As AvisoDeComandaRowChangeEventHandler
-
-        Public Event AvisoDeComandaRowDeleting As AvisoDeComandaRowChangeEventHandler
-
-        Public Event AvisoDeComandaRowDeleted As AvisoDeComandaRowChangeEventHandler
 
         Public Overloads Sub AddAvisoDeComandaRow(ByVal row As AvisoDeComandaRow)
             Me.Rows.Add(row)
@@ -6533,15 +4709,9 @@ Partial Public Class DsMonitorCocina
         Friend Sub InitVars()
             Me.columnid = MyBase.Columns("id")
             Me.columnTerminal = MyBase.Columns("Terminal")
-            Me.columnNumComanda = MyBase.Columns("NumComanda")
             Me.columnSalon_Barra = MyBase.Columns("Salon_Barra")
-            Me.columnNumeroReferencia = MyBase.Columns("NumeroReferencia")
             Me.columnTipo = MyBase.Columns("Tipo")
-            Me.columnDescripcionTipo = MyBase.Columns("DescripcionTipo")
-            Me.columnNombreSalon = MyBase.Columns("NombreSalon")
             Me.columnCodEmpleado = MyBase.Columns("CodEmpleado")
-            Me.columnNombreEmpleado = MyBase.Columns("NombreEmpleado")
-            Me.columnHoraAlta = MyBase.Columns("HoraAlta")
             Me.columnMensaje = MyBase.Columns("Mensaje")
             Me.columnLeido = MyBase.Columns("Leido")
         End Sub
@@ -6551,24 +4721,18 @@ Partial Public Class DsMonitorCocina
             MyBase.Columns.Add(Me.columnid)
             Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerminal)
-            Me.columnNumComanda = New Global.System.Data.DataColumn("NumComanda", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumComanda)
+            MyBase.Columns.Add("NumComanda", GetType(Decimal))
             Me.columnSalon_Barra = New Global.System.Data.DataColumn("Salon_Barra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSalon_Barra)
-            Me.columnNumeroReferencia = New Global.System.Data.DataColumn("NumeroReferencia", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumeroReferencia)
+            MyBase.Columns.Add("NumeroReferencia", GetType(Integer))
             Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo)
-            Me.columnDescripcionTipo = New Global.System.Data.DataColumn("DescripcionTipo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDescripcionTipo)
-            Me.columnNombreSalon = New Global.System.Data.DataColumn("NombreSalon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNombreSalon)
+            MyBase.Columns.Add("DescripcionTipo", GetType(String))
+            MyBase.Columns.Add("NombreSalon", GetType(String))
             Me.columnCodEmpleado = New Global.System.Data.DataColumn("CodEmpleado", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodEmpleado)
-            Me.columnNombreEmpleado = New Global.System.Data.DataColumn("NombreEmpleado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNombreEmpleado)
-            Me.columnHoraAlta = New Global.System.Data.DataColumn("HoraAlta", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHoraAlta)
+            MyBase.Columns.Add("NombreEmpleado", GetType(String))
+            MyBase.Columns.Add("HoraAlta", GetType(Date))
             Me.columnMensaje = New Global.System.Data.DataColumn("Mensaje", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMensaje)
             Me.columnLeido = New Global.System.Data.DataColumn("Leido", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
@@ -6579,22 +4743,18 @@ Partial Public Class DsMonitorCocina
             Me.columnid.AutoIncrementStep = 1
             Me.columnid.AllowDBNull = False
             Me.columnTerminal.AllowDBNull = False
-            Me.columnNumComanda.AllowDBNull = False
+            MyBase.Columns("NumComanda").AllowDBNull = False
             Me.columnSalon_Barra.AllowDBNull = False
-            Me.columnNumeroReferencia.AllowDBNull = False
+            MyBase.Columns("NumeroReferencia").AllowDBNull = False
             Me.columnTipo.AllowDBNull = False
-            Me.columnDescripcionTipo.AllowDBNull = False
-            Me.columnNombreSalon.AllowDBNull = False
+            MyBase.Columns("DescripcionTipo").AllowDBNull = False
+            MyBase.Columns("NombreSalon").AllowDBNull = False
             Me.columnCodEmpleado.AllowDBNull = False
-            Me.columnNombreEmpleado.AllowDBNull = False
-            Me.columnHoraAlta.AllowDBNull = False
+            MyBase.Columns("NombreEmpleado").AllowDBNull = False
+            MyBase.Columns("HoraAlta").AllowDBNull = False
             Me.columnMensaje.AllowDBNull = False
             Me.columnLeido.AllowDBNull = False
         End Sub
-
-        Public Function NewAvisoDeComandaRow() As AvisoDeComandaRow
-            Return CType(Me.NewRow,AvisoDeComandaRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New AvisoDeComandaRow(builder)
@@ -6609,32 +4769,11 @@ Partial Public Class DsMonitorCocina
             RaiseEvent AvisoDeComandaRowChanged(Me, New AvisoDeComandaRowChangeEvent(CType(e.Row,AvisoDeComandaRow), e.Action))
         End Sub
 
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent AvisoDeComandaRowChanging(Me, New AvisoDeComandaRowChangeEvent(CType(e.Row,AvisoDeComandaRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent AvisoDeComandaRowDeleted(Me, New AvisoDeComandaRowChangeEvent(CType(e.Row,AvisoDeComandaRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent AvisoDeComandaRowDeleting(Me, New AvisoDeComandaRowChangeEvent(CType(e.Row,AvisoDeComandaRow), e.Action))
-        End Sub
-
-        Public Sub RemoveAvisoDeComandaRow(ByVal row As AvisoDeComandaRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
     Partial Public Class AvisoDeLineaComandaDataTable
         Inherits Global.System.Data.TypedTableBase(Of AvisoDeLineaComandaRow)
-
-        Private columnIdLinea As Global.System.Data.DataColumn
 
         Private columnMensaje As Global.System.Data.DataColumn
 
@@ -6662,17 +4801,6 @@ Partial Public Class DsMonitorCocina
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
-        Public ReadOnly Property IdLineaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdLinea
-            End Get
-        End Property
-
         Public ReadOnly Property MensajeColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnMensaje
@@ -6692,26 +4820,6 @@ Partial Public Class DsMonitorCocina
             End Get
         End Property
 
-        Public Event AvisoDeLineaComandaRowChanging As AvisoDeLineaComandaRowChangeEventHandler
-
-        Public Event AvisoDeLineaComandaRowChanged As AvisoDeLineaComandaRowChangeEventHandler
-
-        Public Event AvisoDeLineaComandaRowDeleting As AvisoDeLineaComandaRowChangeEventHandler
-
-        Public Event AvisoDeLineaComandaRowDeleted As AvisoDeLineaComandaRowChangeEventHandler
-
-        Public Overloads Sub AddAvisoDeLineaComandaRow(ByVal row As AvisoDeLineaComandaRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddAvisoDeLineaComandaRow(ByVal IdLinea As Integer, ByVal Mensaje As String) As AvisoDeLineaComandaRow
-            Dim rowAvisoDeLineaComandaRow As AvisoDeLineaComandaRow = CType(Me.NewRow,AvisoDeLineaComandaRow)
-            Dim columnValuesArray() As Object = New Object() {IdLinea, Mensaje}
-            rowAvisoDeLineaComandaRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowAvisoDeLineaComandaRow)
-            Return rowAvisoDeLineaComandaRow
-        End Function
-
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As AvisoDeLineaComandaDataTable = CType(MyBase.Clone,AvisoDeLineaComandaDataTable)
             cln.InitVars
@@ -6723,22 +4831,16 @@ Partial Public Class DsMonitorCocina
         End Function
 
         Friend Sub InitVars()
-            Me.columnIdLinea = MyBase.Columns("IdLinea")
             Me.columnMensaje = MyBase.Columns("Mensaje")
         End Sub
 
         Private Sub InitClass()
-            Me.columnIdLinea = New Global.System.Data.DataColumn("IdLinea", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIdLinea)
+            MyBase.Columns.Add("IdLinea", GetType(Integer))
             Me.columnMensaje = New Global.System.Data.DataColumn("Mensaje", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnMensaje)
-            Me.columnIdLinea.AllowDBNull = False
+            MyBase.Columns("IdLinea").AllowDBNull = False
             Me.columnMensaje.AllowDBNull = False
         End Sub
-
-        Public Function NewAvisoDeLineaComandaRow() As AvisoDeLineaComandaRow
-            Return CType(Me.NewRow,AvisoDeLineaComandaRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New AvisoDeLineaComandaRow(builder)
@@ -6747,30 +4849,6 @@ Partial Public Class DsMonitorCocina
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(AvisoDeLineaComandaRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent AvisoDeLineaComandaRowChanged(Me, New AvisoDeLineaComandaRowChangeEvent(CType(e.Row,AvisoDeLineaComandaRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent AvisoDeLineaComandaRowChanging(Me, New AvisoDeLineaComandaRowChangeEvent(CType(e.Row,AvisoDeLineaComandaRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent AvisoDeLineaComandaRowDeleted(Me, New AvisoDeLineaComandaRowChangeEvent(CType(e.Row,AvisoDeLineaComandaRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent AvisoDeLineaComandaRowDeleting(Me, New AvisoDeLineaComandaRowChangeEvent(CType(e.Row,AvisoDeLineaComandaRow), e.Action))
-        End Sub
-
-        Public Sub RemoveAvisoDeLineaComandaRow(ByVal row As AvisoDeLineaComandaRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -6831,32 +4909,6 @@ Partial Public Class DsMonitorCocina
 
     End Class
 
-    Public Class LineasComentariosRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As LineasComentariosRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As LineasComentariosRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As LineasComentariosRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
     Partial Public Class LineasFastFoodRow
         Inherits Global.System.Data.DataRow
 
@@ -6905,10 +4957,10 @@ Partial Public Class DsMonitorCocina
 
         Public Property Destacar() As Boolean
             Get
-                Return CType(Me(Me.tableLineasFastFood.DestacarColumn),Boolean)
+                Return CType(Me("Destacar"),Boolean)
             End Get
             Set
-                Me(Me.tableLineasFastFood.DestacarColumn) = value
+                Me("Destacar") = value
             End Set
         End Property
 
@@ -6921,32 +4973,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-    End Class
-
-    Public Class LineasFastFoodRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As LineasFastFoodRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As LineasFastFoodRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As LineasFastFoodRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class LineasSuplementosRow
@@ -7004,40 +5030,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Function GetSuplementosComentariosRows() As SuplementosComentariosRow()
-            If (Me.Table.ChildRelations("FK_SuplementosComentarios_LineasSuplementos") Is Nothing) Then
-                Return New SuplementosComentariosRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_SuplementosComentarios_LineasSuplementos")),SuplementosComentariosRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class LineasSuplementosRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As LineasSuplementosRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As LineasSuplementosRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As LineasSuplementosRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class SuplementosComentariosRow
@@ -7106,32 +5098,6 @@ Partial Public Class DsMonitorCocina
 
     End Class
 
-    Public Class SuplementosComentariosRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As SuplementosComentariosRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As SuplementosComentariosRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As SuplementosComentariosRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
     Partial Public Class ComandasLineasRow
         Inherits Global.System.Data.DataRow
 
@@ -7180,19 +5146,19 @@ Partial Public Class DsMonitorCocina
 
         Public Property LineaMenu() As Decimal
             Get
-                Return CType(Me(Me.tableComandasLineas.LineaMenuColumn),Decimal)
+                Return CType(Me("LineaMenu"),Decimal)
             End Get
             Set
-                Me(Me.tableComandasLineas.LineaMenuColumn) = value
+                Me("LineaMenu") = value
             End Set
         End Property
 
         Public Property NumCambio() As Integer
             Get
-                Return CType(Me(Me.tableComandasLineas.NumCambioColumn),Integer)
+                Return CType(Me("NumCambio"),Integer)
             End Get
             Set
-                Me(Me.tableComandasLineas.NumCambioColumn) = value
+                Me("NumCambio") = value
             End Set
         End Property
 
@@ -7225,10 +5191,10 @@ Partial Public Class DsMonitorCocina
 
         Public Property Pasado() As Boolean
             Get
-                Return CType(Me(Me.tableComandasLineas.PasadoColumn),Boolean)
+                Return CType(Me("Pasado"),Boolean)
             End Get
             Set
-                Me(Me.tableComandasLineas.PasadoColumn) = value
+                Me("Pasado") = value
             End Set
         End Property
 
@@ -7243,55 +5209,55 @@ Partial Public Class DsMonitorCocina
 
         Public Property HoraAlta() As Date
             Get
-                Return CType(Me(Me.tableComandasLineas.HoraAltaColumn),Date)
+                Return CType(Me("HoraAlta"),Date)
             End Get
             Set
-                Me(Me.tableComandasLineas.HoraAltaColumn) = value
+                Me("HoraAlta") = value
             End Set
         End Property
 
         Public Property MinutosDesdeAltaHastaPasado() As Short
             Get
-                Return CType(Me(Me.tableComandasLineas.MinutosDesdeAltaHastaPasadoColumn),Short)
+                Return CType(Me("MinutosDesdeAltaHastaPasado"),Short)
             End Get
             Set
-                Me(Me.tableComandasLineas.MinutosDesdeAltaHastaPasadoColumn) = value
+                Me("MinutosDesdeAltaHastaPasado") = value
             End Set
         End Property
 
         Public Property IdLineaSubstituta() As Integer
             Get
-                Return CType(Me(Me.tableComandasLineas.IdLineaSubstitutaColumn),Integer)
+                Return CType(Me("IdLineaSubstituta"),Integer)
             End Get
             Set
-                Me(Me.tableComandasLineas.IdLineaSubstitutaColumn) = value
+                Me("IdLineaSubstituta") = value
             End Set
         End Property
 
         Public Property NumImpresion() As Short
             Get
-                Return CType(Me(Me.tableComandasLineas.NumImpresionColumn),Short)
+                Return CType(Me("NumImpresion"),Short)
             End Get
             Set
-                Me(Me.tableComandasLineas.NumImpresionColumn) = value
+                Me("NumImpresion") = value
             End Set
         End Property
 
         Public Property EstadoLinea() As Short
             Get
-                Return CType(Me(Me.tableComandasLineas.EstadoLineaColumn),Short)
+                Return CType(Me("EstadoLinea"),Short)
             End Get
             Set
-                Me(Me.tableComandasLineas.EstadoLineaColumn) = value
+                Me("EstadoLinea") = value
             End Set
         End Property
 
         Public Property Nivel_LineaSustituta() As Byte
             Get
-                Return CType(Me(Me.tableComandasLineas.Nivel_LineaSustitutaColumn),Byte)
+                Return CType(Me("Nivel_LineaSustituta"),Byte)
             End Get
             Set
-                Me(Me.tableComandasLineas.Nivel_LineaSustitutaColumn) = value
+                Me("Nivel_LineaSustituta") = value
             End Set
         End Property
 
@@ -7312,64 +5278,6 @@ Partial Public Class DsMonitorCocina
             End If
         End Function
 
-        Public Function GetLineasFastFoodRows() As LineasFastFoodRow()
-            If (Me.Table.ChildRelations("FK_LineasFastFood_ComandasLineas") Is Nothing) Then
-                Return New LineasFastFoodRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_LineasFastFood_ComandasLineas")),LineasFastFoodRow())
-            End If
-        End Function
-
-        Public Function GetLineasSuplementosRows() As LineasSuplementosRow()
-            If (Me.Table.ChildRelations("FK_LineasSuplementos_ComandasLineas") Is Nothing) Then
-                Return New LineasSuplementosRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_LineasSuplementos_ComandasLineas")),LineasSuplementosRow())
-            End If
-        End Function
-
-        Public Function GetLineasPackRows() As LineasPackRow()
-            If (Me.Table.ChildRelations("FK_LineasPack_ComandasLineas") Is Nothing) Then
-                Return New LineasPackRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_LineasPack_ComandasLineas")),LineasPackRow())
-            End If
-        End Function
-
-        Public Function GetLineasTraspasosRows() As LineasTraspasosRow()
-            If (Me.Table.ChildRelations("FK_LineasTraspasos_ComandasLineas") Is Nothing) Then
-                Return New LineasTraspasosRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_LineasTraspasos_ComandasLineas")),LineasTraspasosRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class ComandasLineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ComandasLineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ComandasLineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ComandasLineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class ComandaNivelesRow
@@ -7427,40 +5335,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Function GetComandasLineasRows() As ComandasLineasRow()
-            If (Me.Table.ChildRelations("FK_ComandasLineas_CN") Is Nothing) Then
-                Return New ComandasLineasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_ComandasLineas_CN")),ComandasLineasRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class ComandaNivelesRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ComandaNivelesRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ComandaNivelesRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ComandaNivelesRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class CabeceraComandaRow
@@ -7608,14 +5482,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Function GetComandaNivelesRows() As ComandaNivelesRow()
-            If (Me.Table.ChildRelations("FK_ComandaNiveles_CabeceraComanda") Is Nothing) Then
-                Return New ComandaNivelesRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_ComandaNiveles_CabeceraComanda")),ComandaNivelesRow())
-            End If
-        End Function
-
     End Class
 
     Public Class CabeceraComandaRowChangeEvent
@@ -7690,14 +5556,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Function GetComandaNivelesRows() As ComandaNivelesRow()
-            If (Me.Table.ChildRelations("FK_ComandaNiveles_NivelPlatos") Is Nothing) Then
-                Return New ComandaNivelesRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_ComandaNiveles_NivelPlatos")),ComandaNivelesRow())
-            End If
-        End Function
-
     End Class
 
     Public Class NivelPlatosRowChangeEvent
@@ -7754,40 +5612,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Function GetVistaResumenPlatosDetalleRows() As VistaResumenPlatosDetalleRow()
-            If (Me.Table.ChildRelations("VistaResumen_VistaResumenPlatosDetalle") Is Nothing) Then
-                Return New VistaResumenPlatosDetalleRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("VistaResumen_VistaResumenPlatosDetalle")),VistaResumenPlatosDetalleRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class VistaResumenRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As VistaResumenRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As VistaResumenRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As VistaResumenRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class LineasPackRow
@@ -7845,40 +5669,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Function GetSuplementosPackRows() As SuplementosPackRow()
-            If (Me.Table.ChildRelations("FK_SuplementosPack_LineasPack") Is Nothing) Then
-                Return New SuplementosPackRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("FK_SuplementosPack_LineasPack")),SuplementosPackRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class LineasPackRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As LineasPackRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As LineasPackRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As LineasPackRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class SuplementosPackRow
@@ -7947,32 +5737,6 @@ Partial Public Class DsMonitorCocina
 
     End Class
 
-    Public Class SuplementosPackRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As SuplementosPackRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As SuplementosPackRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As SuplementosPackRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
-    End Class
-
     Partial Public Class LineasTraspasosRow
         Inherits Global.System.Data.DataRow
 
@@ -8003,19 +5767,19 @@ Partial Public Class DsMonitorCocina
 
         Public Property NumReferenciaMesa() As Integer
             Get
-                Return CType(Me(Me.tableLineasTraspasos.NumReferenciaMesaColumn),Integer)
+                Return CType(Me("NumReferenciaMesa"),Integer)
             End Get
             Set
-                Me(Me.tableLineasTraspasos.NumReferenciaMesaColumn) = value
+                Me("NumReferenciaMesa") = value
             End Set
         End Property
 
         Public Property NumSalon() As Integer
             Get
-                Return CType(Me(Me.tableLineasTraspasos.NumSalonColumn),Integer)
+                Return CType(Me("NumSalon"),Integer)
             End Get
             Set
-                Me(Me.tableLineasTraspasos.NumSalonColumn) = value
+                Me("NumSalon") = value
             End Set
         End Property
 
@@ -8030,10 +5794,10 @@ Partial Public Class DsMonitorCocina
 
         Public Property NumeroComandaCocina() As Integer
             Get
-                Return CType(Me(Me.tableLineasTraspasos.NumeroComandaCocinaColumn),Integer)
+                Return CType(Me("NumeroComandaCocina"),Integer)
             End Get
             Set
-                Me(Me.tableLineasTraspasos.NumeroComandaCocinaColumn) = value
+                Me("NumeroComandaCocina") = value
             End Set
         End Property
 
@@ -8055,32 +5819,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-    End Class
-
-    Public Class LineasTraspasosRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As LineasTraspasosRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As LineasTraspasosRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As LineasTraspasosRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class VistaResumenPlatosDetalleRow
@@ -8111,41 +5849,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-        Public Property VistaResumenRow() As VistaResumenRow
-            Get
-                Return CType(Me.GetParentRow(Me.Table.ParentRelations("VistaResumen_VistaResumenPlatosDetalle")),VistaResumenRow)
-            End Get
-            Set
-                Me.SetParentRow(value, Me.Table.ParentRelations("VistaResumen_VistaResumenPlatosDetalle"))
-            End Set
-        End Property
-
-    End Class
-
-    Public Class VistaResumenPlatosDetalleRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As VistaResumenPlatosDetalleRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As VistaResumenPlatosDetalleRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As VistaResumenPlatosDetalleRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class AvisoDeComandaRow
@@ -8178,10 +5881,10 @@ Partial Public Class DsMonitorCocina
 
         Public Property NumComanda() As Decimal
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.NumComandaColumn),Decimal)
+                Return CType(Me("NumComanda"),Decimal)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.NumComandaColumn) = value
+                Me("NumComanda") = value
             End Set
         End Property
 
@@ -8196,10 +5899,10 @@ Partial Public Class DsMonitorCocina
 
         Public Property NumeroReferencia() As Integer
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.NumeroReferenciaColumn),Integer)
+                Return CType(Me("NumeroReferencia"),Integer)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.NumeroReferenciaColumn) = value
+                Me("NumeroReferencia") = value
             End Set
         End Property
 
@@ -8214,19 +5917,19 @@ Partial Public Class DsMonitorCocina
 
         Public Property DescripcionTipo() As String
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.DescripcionTipoColumn),String)
+                Return CType(Me("DescripcionTipo"),String)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.DescripcionTipoColumn) = value
+                Me("DescripcionTipo") = value
             End Set
         End Property
 
         Public Property NombreSalon() As String
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.NombreSalonColumn),String)
+                Return CType(Me("NombreSalon"),String)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.NombreSalonColumn) = value
+                Me("NombreSalon") = value
             End Set
         End Property
 
@@ -8241,19 +5944,19 @@ Partial Public Class DsMonitorCocina
 
         Public Property NombreEmpleado() As String
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.NombreEmpleadoColumn),String)
+                Return CType(Me("NombreEmpleado"),String)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.NombreEmpleadoColumn) = value
+                Me("NombreEmpleado") = value
             End Set
         End Property
 
         Public Property HoraAlta() As Date
             Get
-                Return CType(Me(Me.tableAvisoDeComanda.HoraAltaColumn),Date)
+                Return CType(Me("HoraAlta"),Date)
             End Get
             Set
-                Me(Me.tableAvisoDeComanda.HoraAltaColumn) = value
+                Me("HoraAlta") = value
             End Set
         End Property
 
@@ -8315,10 +6018,10 @@ Partial Public Class DsMonitorCocina
 
         Public Property IdLinea() As Integer
             Get
-                Return CType(Me(Me.tableAvisoDeLineaComanda.IdLineaColumn),Integer)
+                Return CType(Me("IdLinea"),Integer)
             End Get
             Set
-                Me(Me.tableAvisoDeLineaComanda.IdLineaColumn) = value
+                Me("IdLinea") = value
             End Set
         End Property
 
@@ -8331,32 +6034,6 @@ Partial Public Class DsMonitorCocina
             End Set
         End Property
 
-    End Class
-
-    Public Class AvisoDeLineaComandaRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As AvisoDeLineaComandaRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As AvisoDeLineaComandaRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As AvisoDeLineaComandaRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class
@@ -8469,105 +6146,13 @@ Partial Public Class DsConfigCocina
         End If
     End Sub
 
-    Private Function ShouldSerializeConfiguracionMonitor() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeNivelPlatos() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeConexiones() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeDtCoDesc() As Boolean
-        Return False
-    End Function
-
-    Public Delegate Sub ConfiguracionMonitorRowChangeEventHandler(ByVal sender As Object, ByVal e As ConfiguracionMonitorRowChangeEvent)
-
     Public Delegate Sub NivelPlatosRowChangeEventHandler(ByVal sender As Object, ByVal e As NivelPlatosRowChangeEvent)
-
-    Public Delegate Sub ConexionesRowChangeEventHandler(ByVal sender As Object, ByVal e As ConexionesRowChangeEvent)
-
-    Public Delegate Sub DtCoDescRowChangeEventHandler(ByVal sender As Object, ByVal e As DtCoDescRowChangeEvent)
 
     <Global.System.Serializable()>  _
     Partial Public Class ConfiguracionMonitorDataTable
         Inherits Global.System.Data.TypedTableBase(Of ConfiguracionMonitorRow)
 
         Private columnCodigo As Global.System.Data.DataColumn
-
-        Private columnComportamientoCambios As Global.System.Data.DataColumn
-
-        Private columnBorrarMesasFacturadas As Global.System.Data.DataColumn
-
-        Private columnOrdenacionComandas As Global.System.Data.DataColumn
-
-        Private columnRutaSonidoNuevaComanda As Global.System.Data.DataColumn
-
-        Private columnRutaSonidoModificacionComanda As Global.System.Data.DataColumn
-
-        Private columnMostrarResumen As Global.System.Data.DataColumn
-
-        Private columnExpandirResumen As Global.System.Data.DataColumn
-
-        Private columnRutaSonidoAviso As Global.System.Data.DataColumn
-
-        Private columnColorPorNivel As Global.System.Data.DataColumn
-
-        Private columnColorPorNivelEnSublineas As Global.System.Data.DataColumn
-
-        Private columnMostrarCabeceraDeNivel As Global.System.Data.DataColumn
-
-        Private columnMostrarEmpleadoApertura As Global.System.Data.DataColumn
-
-        Private columnTipoNumeracionesVisibles As Global.System.Data.DataColumn
-
-        Private columnAvisosTPVTipo As Global.System.Data.DataColumn
-
-        Private columnEstadoLineaCantada As Global.System.Data.DataColumn
-
-        Private columnMostrarNoCantadasEnResumen As Global.System.Data.DataColumn
-
-        Private columnNumFilasEnPantalla As Global.System.Data.DataColumn
-
-        Private columnNumColumnasEnPantalla As Global.System.Data.DataColumn
-
-        Private columnAvisosTPVEmpleado As Global.System.Data.DataColumn
-
-        Private columnAlReestablecerLinea As Global.System.Data.DataColumn
-
-        Private columnNombreParaTPV As Global.System.Data.DataColumn
-
-        Private columnAutoscrollComandaRemota As Global.System.Data.DataColumn
-
-        Private columnComandaRedondeada As Global.System.Data.DataColumn
-
-        Private columnLineasVaciasEnResumen As Global.System.Data.DataColumn
-
-        Private columnAutoscrollTipo As Global.System.Data.DataColumn
-
-        Private columnTipoLineaComandaVisual As Global.System.Data.DataColumn
-
-        Private columnNivelesMostrados As Global.System.Data.DataColumn
-
-        Private columnColorFondoComanda As Global.System.Data.DataColumn
-
-        Private columnColorFondoResumen As Global.System.Data.DataColumn
-
-        Private columnComandasBarra_MonitorEntregas As Global.System.Data.DataColumn
-
-        Private columnComandasMesas_MonitorEntregas As Global.System.Data.DataColumn
-
-        Private columnComandasSDO_MonitorEntregas As Global.System.Data.DataColumn
-
-        Private columnComportamientoAlServirUltimaLinea As Global.System.Data.DataColumn
-
-        Private columnIdPantalla As Global.System.Data.DataColumn
-
-        Private columnXXX As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -8577,240 +6162,9 @@ Partial Public Class DsConfigCocina
             Me.EndInit
         End Sub
 
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
-        End Sub
-
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCodigo
-            End Get
-        End Property
-
-        Public ReadOnly Property ComportamientoCambiosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnComportamientoCambios
-            End Get
-        End Property
-
-        Public ReadOnly Property BorrarMesasFacturadasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBorrarMesasFacturadas
-            End Get
-        End Property
-
-        Public ReadOnly Property OrdenacionComandasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnOrdenacionComandas
-            End Get
-        End Property
-
-        Public ReadOnly Property RutaSonidoNuevaComandaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRutaSonidoNuevaComanda
-            End Get
-        End Property
-
-        Public ReadOnly Property RutaSonidoModificacionComandaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRutaSonidoModificacionComanda
-            End Get
-        End Property
-
-        Public ReadOnly Property MostrarResumenColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMostrarResumen
-            End Get
-        End Property
-
-        Public ReadOnly Property ExpandirResumenColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnExpandirResumen
-            End Get
-        End Property
-
-        Public ReadOnly Property RutaSonidoAvisoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnRutaSonidoAviso
-            End Get
-        End Property
-
-        Public ReadOnly Property ColorPorNivelColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnColorPorNivel
-            End Get
-        End Property
-
-        Public ReadOnly Property ColorPorNivelEnSublineasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnColorPorNivelEnSublineas
-            End Get
-        End Property
-
-        Public ReadOnly Property MostrarCabeceraDeNivelColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMostrarCabeceraDeNivel
-            End Get
-        End Property
-
-        Public ReadOnly Property MostrarEmpleadoAperturaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMostrarEmpleadoApertura
-            End Get
-        End Property
-
-        Public ReadOnly Property TipoNumeracionesVisiblesColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTipoNumeracionesVisibles
-            End Get
-        End Property
-
-        Public ReadOnly Property AvisosTPVTipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAvisosTPVTipo
-            End Get
-        End Property
-
-        Public ReadOnly Property EstadoLineaCantadaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEstadoLineaCantada
-            End Get
-        End Property
-
-        Public ReadOnly Property MostrarNoCantadasEnResumenColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMostrarNoCantadasEnResumen
-            End Get
-        End Property
-
-        Public ReadOnly Property NumFilasEnPantallaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumFilasEnPantalla
-            End Get
-        End Property
-
-        Public ReadOnly Property NumColumnasEnPantallaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumColumnasEnPantalla
-            End Get
-        End Property
-
-        Public ReadOnly Property AvisosTPVEmpleadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAvisosTPVEmpleado
-            End Get
-        End Property
-
-        Public ReadOnly Property AlReestablecerLineaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAlReestablecerLinea
-            End Get
-        End Property
-
-        Public ReadOnly Property NombreParaTPVColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNombreParaTPV
-            End Get
-        End Property
-
-        Public ReadOnly Property AutoscrollComandaRemotaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAutoscrollComandaRemota
-            End Get
-        End Property
-
-        Public ReadOnly Property ComandaRedondeadaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnComandaRedondeada
-            End Get
-        End Property
-
-        Public ReadOnly Property LineasVaciasEnResumenColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineasVaciasEnResumen
-            End Get
-        End Property
-
-        Public ReadOnly Property AutoscrollTipoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAutoscrollTipo
-            End Get
-        End Property
-
-        Public ReadOnly Property TipoLineaComandaVisualColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTipoLineaComandaVisual
-            End Get
-        End Property
-
-        Public ReadOnly Property NivelesMostradosColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNivelesMostrados
-            End Get
-        End Property
-
-        Public ReadOnly Property ColorFondoComandaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnColorFondoComanda
-            End Get
-        End Property
-
-        Public ReadOnly Property ColorFondoResumenColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnColorFondoResumen
-            End Get
-        End Property
-
-        Public ReadOnly Property ComandasBarra_MonitorEntregasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnComandasBarra_MonitorEntregas
-            End Get
-        End Property
-
-        Public ReadOnly Property ComandasMesas_MonitorEntregasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnComandasMesas_MonitorEntregas
-            End Get
-        End Property
-
-        Public ReadOnly Property ComandasSDO_MonitorEntregasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnComandasSDO_MonitorEntregas
-            End Get
-        End Property
-
-        Public ReadOnly Property ComportamientoAlServirUltimaLineaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnComportamientoAlServirUltimaLinea
-            End Get
-        End Property
-
-        Public ReadOnly Property IdPantallaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnIdPantalla
-            End Get
-        End Property
-
-        Public ReadOnly Property XXXColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnXXX
             End Get
         End Property
 
@@ -8826,14 +6180,6 @@ Partial Public Class DsConfigCocina
                 Return CType(Me.Rows(index),ConfiguracionMonitorRow)
             End Get
         End Property
-
-        Public Event ConfiguracionMonitorRowChanging As ConfiguracionMonitorRowChangeEventHandler
-
-        Public Event ConfiguracionMonitorRowChanged As ConfiguracionMonitorRowChangeEventHandler
-
-        Public Event ConfiguracionMonitorRowDeleting As ConfiguracionMonitorRowChangeEventHandler
-
-        Public Event ConfiguracionMonitorRowDeleted As ConfiguracionMonitorRowChangeEventHandler
 
         Public Overloads Sub AddConfiguracionMonitorRow(ByVal row As ConfiguracionMonitorRow)
             Me.Rows.Add(row)
@@ -8863,153 +6209,83 @@ Partial Public Class DsConfigCocina
 
         Friend Sub InitVars()
             Me.columnCodigo = MyBase.Columns("Codigo")
-            Me.columnComportamientoCambios = MyBase.Columns("ComportamientoCambios")
-            Me.columnBorrarMesasFacturadas = MyBase.Columns("BorrarMesasFacturadas")
-            Me.columnOrdenacionComandas = MyBase.Columns("OrdenacionComandas")
-            Me.columnRutaSonidoNuevaComanda = MyBase.Columns("RutaSonidoNuevaComanda")
-            Me.columnRutaSonidoModificacionComanda = MyBase.Columns("RutaSonidoModificacionComanda")
-            Me.columnMostrarResumen = MyBase.Columns("MostrarResumen")
-            Me.columnExpandirResumen = MyBase.Columns("ExpandirResumen")
-            Me.columnRutaSonidoAviso = MyBase.Columns("RutaSonidoAviso")
-            Me.columnColorPorNivel = MyBase.Columns("ColorPorNivel")
-            Me.columnColorPorNivelEnSublineas = MyBase.Columns("ColorPorNivelEnSublineas")
-            Me.columnMostrarCabeceraDeNivel = MyBase.Columns("MostrarCabeceraDeNivel")
-            Me.columnMostrarEmpleadoApertura = MyBase.Columns("MostrarEmpleadoApertura")
-            Me.columnTipoNumeracionesVisibles = MyBase.Columns("TipoNumeracionesVisibles")
-            Me.columnAvisosTPVTipo = MyBase.Columns("AvisosTPVTipo")
-            Me.columnEstadoLineaCantada = MyBase.Columns("EstadoLineaCantada")
-            Me.columnMostrarNoCantadasEnResumen = MyBase.Columns("MostrarNoCantadasEnResumen")
-            Me.columnNumFilasEnPantalla = MyBase.Columns("NumFilasEnPantalla")
-            Me.columnNumColumnasEnPantalla = MyBase.Columns("NumColumnasEnPantalla")
-            Me.columnAvisosTPVEmpleado = MyBase.Columns("AvisosTPVEmpleado")
-            Me.columnAlReestablecerLinea = MyBase.Columns("AlReestablecerLinea")
-            Me.columnNombreParaTPV = MyBase.Columns("NombreParaTPV")
-            Me.columnAutoscrollComandaRemota = MyBase.Columns("AutoscrollComandaRemota")
-            Me.columnComandaRedondeada = MyBase.Columns("ComandaRedondeada")
-            Me.columnLineasVaciasEnResumen = MyBase.Columns("LineasVaciasEnResumen")
-            Me.columnAutoscrollTipo = MyBase.Columns("AutoscrollTipo")
-            Me.columnTipoLineaComandaVisual = MyBase.Columns("TipoLineaComandaVisual")
-            Me.columnNivelesMostrados = MyBase.Columns("NivelesMostrados")
-            Me.columnColorFondoComanda = MyBase.Columns("ColorFondoComanda")
-            Me.columnColorFondoResumen = MyBase.Columns("ColorFondoResumen")
-            Me.columnComandasBarra_MonitorEntregas = MyBase.Columns("ComandasBarra_MonitorEntregas")
-            Me.columnComandasMesas_MonitorEntregas = MyBase.Columns("ComandasMesas_MonitorEntregas")
-            Me.columnComandasSDO_MonitorEntregas = MyBase.Columns("ComandasSDO_MonitorEntregas")
-            Me.columnComportamientoAlServirUltimaLinea = MyBase.Columns("ComportamientoAlServirUltimaLinea")
-            Me.columnIdPantalla = MyBase.Columns("IdPantalla")
-            Me.columnXXX = MyBase.Columns("XXX")
         End Sub
 
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
-            Me.columnComportamientoCambios = New Global.System.Data.DataColumn("ComportamientoCambios", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnComportamientoCambios)
-            Me.columnBorrarMesasFacturadas = New Global.System.Data.DataColumn("BorrarMesasFacturadas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBorrarMesasFacturadas)
-            Me.columnOrdenacionComandas = New Global.System.Data.DataColumn("OrdenacionComandas", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnOrdenacionComandas)
-            Me.columnRutaSonidoNuevaComanda = New Global.System.Data.DataColumn("RutaSonidoNuevaComanda", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRutaSonidoNuevaComanda)
-            Me.columnRutaSonidoModificacionComanda = New Global.System.Data.DataColumn("RutaSonidoModificacionComanda", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRutaSonidoModificacionComanda)
-            Me.columnMostrarResumen = New Global.System.Data.DataColumn("MostrarResumen", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMostrarResumen)
-            Me.columnExpandirResumen = New Global.System.Data.DataColumn("ExpandirResumen", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnExpandirResumen)
-            Me.columnRutaSonidoAviso = New Global.System.Data.DataColumn("RutaSonidoAviso", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnRutaSonidoAviso)
-            Me.columnColorPorNivel = New Global.System.Data.DataColumn("ColorPorNivel", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnColorPorNivel)
-            Me.columnColorPorNivelEnSublineas = New Global.System.Data.DataColumn("ColorPorNivelEnSublineas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnColorPorNivelEnSublineas)
-            Me.columnMostrarCabeceraDeNivel = New Global.System.Data.DataColumn("MostrarCabeceraDeNivel", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMostrarCabeceraDeNivel)
-            Me.columnMostrarEmpleadoApertura = New Global.System.Data.DataColumn("MostrarEmpleadoApertura", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMostrarEmpleadoApertura)
-            Me.columnTipoNumeracionesVisibles = New Global.System.Data.DataColumn("TipoNumeracionesVisibles", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTipoNumeracionesVisibles)
-            Me.columnAvisosTPVTipo = New Global.System.Data.DataColumn("AvisosTPVTipo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAvisosTPVTipo)
-            Me.columnEstadoLineaCantada = New Global.System.Data.DataColumn("EstadoLineaCantada", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEstadoLineaCantada)
-            Me.columnMostrarNoCantadasEnResumen = New Global.System.Data.DataColumn("MostrarNoCantadasEnResumen", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMostrarNoCantadasEnResumen)
-            Me.columnNumFilasEnPantalla = New Global.System.Data.DataColumn("NumFilasEnPantalla", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumFilasEnPantalla)
-            Me.columnNumColumnasEnPantalla = New Global.System.Data.DataColumn("NumColumnasEnPantalla", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumColumnasEnPantalla)
-            Me.columnAvisosTPVEmpleado = New Global.System.Data.DataColumn("AvisosTPVEmpleado", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAvisosTPVEmpleado)
-            Me.columnAlReestablecerLinea = New Global.System.Data.DataColumn("AlReestablecerLinea", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAlReestablecerLinea)
-            Me.columnNombreParaTPV = New Global.System.Data.DataColumn("NombreParaTPV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNombreParaTPV)
-            Me.columnAutoscrollComandaRemota = New Global.System.Data.DataColumn("AutoscrollComandaRemota", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAutoscrollComandaRemota)
-            Me.columnComandaRedondeada = New Global.System.Data.DataColumn("ComandaRedondeada", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnComandaRedondeada)
-            Me.columnLineasVaciasEnResumen = New Global.System.Data.DataColumn("LineasVaciasEnResumen", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineasVaciasEnResumen)
-            Me.columnAutoscrollTipo = New Global.System.Data.DataColumn("AutoscrollTipo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAutoscrollTipo)
-            Me.columnTipoLineaComandaVisual = New Global.System.Data.DataColumn("TipoLineaComandaVisual", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTipoLineaComandaVisual)
-            Me.columnNivelesMostrados = New Global.System.Data.DataColumn("NivelesMostrados", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNivelesMostrados)
-            Me.columnColorFondoComanda = New Global.System.Data.DataColumn("ColorFondoComanda", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnColorFondoComanda)
-            Me.columnColorFondoResumen = New Global.System.Data.DataColumn("ColorFondoResumen", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnColorFondoResumen)
-            Me.columnComandasBarra_MonitorEntregas = New Global.System.Data.DataColumn("ComandasBarra_MonitorEntregas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnComandasBarra_MonitorEntregas)
-            Me.columnComandasMesas_MonitorEntregas = New Global.System.Data.DataColumn("ComandasMesas_MonitorEntregas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnComandasMesas_MonitorEntregas)
-            Me.columnComandasSDO_MonitorEntregas = New Global.System.Data.DataColumn("ComandasSDO_MonitorEntregas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnComandasSDO_MonitorEntregas)
-            Me.columnComportamientoAlServirUltimaLinea = New Global.System.Data.DataColumn("ComportamientoAlServirUltimaLinea", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnComportamientoAlServirUltimaLinea)
-            Me.columnIdPantalla = New Global.System.Data.DataColumn("IdPantalla", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnIdPantalla)
-            Me.columnXXX = New Global.System.Data.DataColumn("XXX", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnXXX)
+            MyBase.Columns.Add("ComportamientoCambios", GetType(Byte))
+            MyBase.Columns.Add("BorrarMesasFacturadas", GetType(Boolean))
+            MyBase.Columns.Add("OrdenacionComandas", GetType(Byte))
+            MyBase.Columns.Add("RutaSonidoNuevaComanda", GetType(String))
+            MyBase.Columns.Add("RutaSonidoModificacionComanda", GetType(String))
+            MyBase.Columns.Add("MostrarResumen", GetType(Boolean))
+            MyBase.Columns.Add("ExpandirResumen", GetType(Boolean))
+            MyBase.Columns.Add("RutaSonidoAviso", GetType(String))
+            MyBase.Columns.Add("ColorPorNivel", GetType(Boolean))
+            MyBase.Columns.Add("ColorPorNivelEnSublineas", GetType(Boolean))
+            MyBase.Columns.Add("MostrarCabeceraDeNivel", GetType(Boolean))
+            MyBase.Columns.Add("MostrarEmpleadoApertura", GetType(Boolean))
+            MyBase.Columns.Add("TipoNumeracionesVisibles", GetType(Integer))
+            MyBase.Columns.Add("AvisosTPVTipo", GetType(Integer))
+            MyBase.Columns.Add("EstadoLineaCantada", GetType(Boolean))
+            MyBase.Columns.Add("MostrarNoCantadasEnResumen", GetType(Boolean))
+            MyBase.Columns.Add("NumFilasEnPantalla", GetType(Integer))
+            MyBase.Columns.Add("NumColumnasEnPantalla", GetType(Integer))
+            MyBase.Columns.Add("AvisosTPVEmpleado", GetType(Integer))
+            MyBase.Columns.Add("AlReestablecerLinea", GetType(Integer))
+            MyBase.Columns.Add("NombreParaTPV", GetType(String))
+            MyBase.Columns.Add("AutoscrollComandaRemota", GetType(Boolean))
+            MyBase.Columns.Add("ComandaRedondeada", GetType(Boolean))
+            MyBase.Columns.Add("LineasVaciasEnResumen", GetType(Boolean))
+            MyBase.Columns.Add("AutoscrollTipo", GetType(Integer))
+            MyBase.Columns.Add("TipoLineaComandaVisual", GetType(Integer))
+            MyBase.Columns.Add("NivelesMostrados", GetType(Integer))
+            MyBase.Columns.Add("ColorFondoComanda", GetType(Integer))
+            MyBase.Columns.Add("ColorFondoResumen", GetType(Integer))
+            MyBase.Columns.Add("ComandasBarra_MonitorEntregas", GetType(Boolean))
+            MyBase.Columns.Add("ComandasMesas_MonitorEntregas", GetType(Boolean))
+            MyBase.Columns.Add("ComandasSDO_MonitorEntregas", GetType(Boolean))
+            MyBase.Columns.Add("ComportamientoAlServirUltimaLinea", GetType(Integer))
+            MyBase.Columns.Add("IdPantalla", GetType(Integer))
+            MyBase.Columns.Add("XXX", GetType(Integer))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, True))
             Me.columnCodigo.AllowDBNull = False
-            Me.columnComportamientoCambios.AllowDBNull = False
-            Me.columnBorrarMesasFacturadas.AllowDBNull = False
-            Me.columnOrdenacionComandas.AllowDBNull = False
-            Me.columnRutaSonidoNuevaComanda.AllowDBNull = False
-            Me.columnRutaSonidoModificacionComanda.AllowDBNull = False
-            Me.columnMostrarResumen.AllowDBNull = False
-            Me.columnExpandirResumen.AllowDBNull = False
-            Me.columnRutaSonidoAviso.AllowDBNull = False
-            Me.columnColorPorNivel.AllowDBNull = False
-            Me.columnColorPorNivelEnSublineas.AllowDBNull = False
-            Me.columnMostrarCabeceraDeNivel.AllowDBNull = False
-            Me.columnMostrarEmpleadoApertura.AllowDBNull = False
-            Me.columnTipoNumeracionesVisibles.AllowDBNull = False
-            Me.columnAvisosTPVTipo.AllowDBNull = False
-            Me.columnEstadoLineaCantada.AllowDBNull = False
-            Me.columnMostrarNoCantadasEnResumen.AllowDBNull = False
-            Me.columnNumFilasEnPantalla.AllowDBNull = False
-            Me.columnNumColumnasEnPantalla.AllowDBNull = False
-            Me.columnAvisosTPVEmpleado.AllowDBNull = False
-            Me.columnAlReestablecerLinea.AllowDBNull = False
-            Me.columnNombreParaTPV.AllowDBNull = False
-            Me.columnAutoscrollComandaRemota.AllowDBNull = False
-            Me.columnComandaRedondeada.AllowDBNull = False
-            Me.columnLineasVaciasEnResumen.AllowDBNull = False
-            Me.columnAutoscrollTipo.AllowDBNull = False
-            Me.columnTipoLineaComandaVisual.AllowDBNull = False
-            Me.columnNivelesMostrados.AllowDBNull = False
-            Me.columnColorFondoComanda.AllowDBNull = False
-            Me.columnColorFondoResumen.AllowDBNull = False
-            Me.columnComandasBarra_MonitorEntregas.AllowDBNull = False
-            Me.columnComandasMesas_MonitorEntregas.AllowDBNull = False
-            Me.columnComandasSDO_MonitorEntregas.AllowDBNull = False
-            Me.columnComportamientoAlServirUltimaLinea.AllowDBNull = False
-            Me.columnIdPantalla.AllowDBNull = False
-            Me.columnXXX.AllowDBNull = False
+            MyBase.Columns("ComportamientoCambios").AllowDBNull = False
+            MyBase.Columns("BorrarMesasFacturadas").AllowDBNull = False
+            MyBase.Columns("OrdenacionComandas").AllowDBNull = False
+            MyBase.Columns("RutaSonidoNuevaComanda").AllowDBNull = False
+            MyBase.Columns("RutaSonidoModificacionComanda").AllowDBNull = False
+            MyBase.Columns("MostrarResumen").AllowDBNull = False
+            MyBase.Columns("ExpandirResumen").AllowDBNull = False
+            MyBase.Columns("RutaSonidoAviso").AllowDBNull = False
+            MyBase.Columns("ColorPorNivel").AllowDBNull = False
+            MyBase.Columns("ColorPorNivelEnSublineas").AllowDBNull = False
+            MyBase.Columns("MostrarCabeceraDeNivel").AllowDBNull = False
+            MyBase.Columns("MostrarEmpleadoApertura").AllowDBNull = False
+            MyBase.Columns("TipoNumeracionesVisibles").AllowDBNull = False
+            MyBase.Columns("AvisosTPVTipo").AllowDBNull = False
+            MyBase.Columns("EstadoLineaCantada").AllowDBNull = False
+            MyBase.Columns("MostrarNoCantadasEnResumen").AllowDBNull = False
+            MyBase.Columns("NumFilasEnPantalla").AllowDBNull = False
+            MyBase.Columns("NumColumnasEnPantalla").AllowDBNull = False
+            MyBase.Columns("AvisosTPVEmpleado").AllowDBNull = False
+            MyBase.Columns("AlReestablecerLinea").AllowDBNull = False
+            MyBase.Columns("NombreParaTPV").AllowDBNull = False
+            MyBase.Columns("AutoscrollComandaRemota").AllowDBNull = False
+            MyBase.Columns("ComandaRedondeada").AllowDBNull = False
+            MyBase.Columns("LineasVaciasEnResumen").AllowDBNull = False
+            MyBase.Columns("AutoscrollTipo").AllowDBNull = False
+            MyBase.Columns("TipoLineaComandaVisual").AllowDBNull = False
+            MyBase.Columns("NivelesMostrados").AllowDBNull = False
+            MyBase.Columns("ColorFondoComanda").AllowDBNull = False
+            MyBase.Columns("ColorFondoResumen").AllowDBNull = False
+            MyBase.Columns("ComandasBarra_MonitorEntregas").AllowDBNull = False
+            MyBase.Columns("ComandasMesas_MonitorEntregas").AllowDBNull = False
+            MyBase.Columns("ComandasSDO_MonitorEntregas").AllowDBNull = False
+            MyBase.Columns("ComportamientoAlServirUltimaLinea").AllowDBNull = False
+            MyBase.Columns("IdPantalla").AllowDBNull = False
+            MyBase.Columns("XXX").AllowDBNull = False
         End Sub
 
         Public Function NewConfiguracionMonitorRow() As ConfiguracionMonitorRow
@@ -9024,30 +6300,6 @@ Partial Public Class DsConfigCocina
             Return GetType(ConfiguracionMonitorRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ConfiguracionMonitorRowChanged(Me, New ConfiguracionMonitorRowChangeEvent(CType(e.Row,ConfiguracionMonitorRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ConfiguracionMonitorRowChanging(Me, New ConfiguracionMonitorRowChangeEvent(CType(e.Row,ConfiguracionMonitorRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ConfiguracionMonitorRowDeleted(Me, New ConfiguracionMonitorRowChangeEvent(CType(e.Row,ConfiguracionMonitorRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ConfiguracionMonitorRowDeleting(Me, New ConfiguracionMonitorRowChangeEvent(CType(e.Row,ConfiguracionMonitorRow), e.Action))
-        End Sub
-
-        Public Sub RemoveConfiguracionMonitorRow(ByVal row As ConfiguracionMonitorRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -9055,11 +6307,8 @@ Partial Public Class DsConfigCocina
         Inherits Global.System.Data.TypedTableBase(Of NivelPlatosRow)
 
         Private columnCodigo As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
         Private columnColorFondo As Global.System.Data.DataColumn
-
         Private columnColorLetra As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -9068,27 +6317,6 @@ Partial Public Class DsConfigCocina
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
@@ -9217,10 +6445,6 @@ Partial Public Class DsConfigCocina
             RaiseEvent NivelPlatosRowDeleting(Me, New NivelPlatosRowChangeEvent(CType(e.Row,NivelPlatosRow), e.Action))
         End Sub
 
-        Public Sub RemoveNivelPlatosRow(ByVal row As NivelPlatosRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -9228,16 +6452,10 @@ Partial Public Class DsConfigCocina
         Inherits Global.System.Data.TypedTableBase(Of ConexionesRow)
 
         Private columnCodigo As Global.System.Data.DataColumn
-
         Private columnTipoConexion As Global.System.Data.DataColumn
-
         Private columnDireccion As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
         Private columnPuerto As Global.System.Data.DataColumn
-
-        Private columnActiva As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -9245,27 +6463,6 @@ Partial Public Class DsConfigCocina
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
@@ -9298,12 +6495,6 @@ Partial Public Class DsConfigCocina
             End Get
         End Property
 
-        Public ReadOnly Property ActivaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActiva
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -9316,14 +6507,6 @@ Partial Public Class DsConfigCocina
                 Return CType(Me.Rows(index),ConexionesRow)
             End Get
         End Property
-
-        Public Event ConexionesRowChanging As ConexionesRowChangeEventHandler
-
-        Public Event ConexionesRowChanged As ConexionesRowChangeEventHandler
-
-        Public Event ConexionesRowDeleting As ConexionesRowChangeEventHandler
-
-        Public Event ConexionesRowDeleted As ConexionesRowChangeEventHandler
 
         Public Overloads Sub AddConexionesRow(ByVal row As ConexionesRow)
             Me.Rows.Add(row)
@@ -9357,7 +6540,6 @@ Partial Public Class DsConfigCocina
             Me.columnDireccion = MyBase.Columns("Direccion")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
             Me.columnPuerto = MyBase.Columns("Puerto")
-            Me.columnActiva = MyBase.Columns("Activa")
         End Sub
 
         Private Sub InitClass()
@@ -9371,20 +6553,15 @@ Partial Public Class DsConfigCocina
             MyBase.Columns.Add(Me.columnDescripcion)
             Me.columnPuerto = New Global.System.Data.DataColumn("Puerto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPuerto)
-            Me.columnActiva = New Global.System.Data.DataColumn("Activa", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActiva)
+            MyBase.Columns.Add("Activa", GetType(Boolean))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, True))
             Me.columnCodigo.AllowDBNull = False
             Me.columnTipoConexion.AllowDBNull = False
             Me.columnDireccion.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
             Me.columnPuerto.AllowDBNull = False
-            Me.columnActiva.AllowDBNull = False
+            MyBase.Columns("Activa").AllowDBNull = False
         End Sub
-
-        Public Function NewConexionesRow() As ConexionesRow
-            Return CType(Me.NewRow,ConexionesRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ConexionesRow(builder)
@@ -9394,30 +6571,6 @@ Partial Public Class DsConfigCocina
             Return GetType(ConexionesRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ConexionesRowChanged(Me, New ConexionesRowChangeEvent(CType(e.Row,ConexionesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ConexionesRowChanging(Me, New ConexionesRowChangeEvent(CType(e.Row,ConexionesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ConexionesRowDeleted(Me, New ConexionesRowChangeEvent(CType(e.Row,ConexionesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ConexionesRowDeleting(Me, New ConexionesRowChangeEvent(CType(e.Row,ConexionesRow), e.Action))
-        End Sub
-
-        Public Sub RemoveConexionesRow(ByVal row As ConexionesRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -9425,7 +6578,6 @@ Partial Public Class DsConfigCocina
         Inherits Global.System.Data.TypedTableBase(Of DtCoDescRow)
 
         Private columnCodigo As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -9434,27 +6586,6 @@ Partial Public Class DsConfigCocina
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
@@ -9481,14 +6612,6 @@ Partial Public Class DsConfigCocina
                 Return CType(Me.Rows(index),DtCoDescRow)
             End Get
         End Property
-
-        Public Event DtCoDescRowChanging As DtCoDescRowChangeEventHandler
-
-        Public Event DtCoDescRowChanged As DtCoDescRowChangeEventHandler
-
-        Public Event DtCoDescRowDeleting As DtCoDescRowChangeEventHandler
-
-        Public Event DtCoDescRowDeleted As DtCoDescRowChangeEventHandler
 
         Public Overloads Sub AddDtCoDescRow(ByVal row As DtCoDescRow)
             Me.Rows.Add(row)
@@ -9531,10 +6654,6 @@ Partial Public Class DsConfigCocina
             Me.columnDescripcion.AllowDBNull = False
         End Sub
 
-        Public Function NewDtCoDescRow() As DtCoDescRow
-            Return CType(Me.NewRow,DtCoDescRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New DtCoDescRow(builder)
         End Function
@@ -9542,30 +6661,6 @@ Partial Public Class DsConfigCocina
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(DtCoDescRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent DtCoDescRowChanged(Me, New DtCoDescRowChangeEvent(CType(e.Row,DtCoDescRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent DtCoDescRowChanging(Me, New DtCoDescRowChangeEvent(CType(e.Row,DtCoDescRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent DtCoDescRowDeleted(Me, New DtCoDescRowChangeEvent(CType(e.Row,DtCoDescRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent DtCoDescRowDeleting(Me, New DtCoDescRowChangeEvent(CType(e.Row,DtCoDescRow), e.Action))
-        End Sub
-
-        Public Sub RemoveDtCoDescRow(ByVal row As DtCoDescRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -9590,345 +6685,319 @@ Partial Public Class DsConfigCocina
 
         Public Property ComportamientoCambios() As Byte
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ComportamientoCambiosColumn),Byte)
+                Return CType(Me("ComportamientoCambios"),Byte)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ComportamientoCambiosColumn) = value
+                Me("ComportamientoCambios") = value
             End Set
         End Property
 
         Public Property BorrarMesasFacturadas() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.BorrarMesasFacturadasColumn),Boolean)
+                Return CType(Me("BorrarMesasFacturadas"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.BorrarMesasFacturadasColumn) = value
+                Me("BorrarMesasFacturadas") = value
             End Set
         End Property
 
         Public Property OrdenacionComandas() As Byte
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.OrdenacionComandasColumn),Byte)
+                Return CType(Me("OrdenacionComandas"),Byte)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.OrdenacionComandasColumn) = value
+                Me("OrdenacionComandas") = value
             End Set
         End Property
 
         Public Property RutaSonidoNuevaComanda() As String
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.RutaSonidoNuevaComandaColumn),String)
+                Return CType(Me("RutaSonidoNuevaComanda"),String)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.RutaSonidoNuevaComandaColumn) = value
+                Me("RutaSonidoNuevaComanda") = value
             End Set
         End Property
 
         Public Property RutaSonidoModificacionComanda() As String
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.RutaSonidoModificacionComandaColumn),String)
+                Return CType(Me("RutaSonidoModificacionComanda"),String)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.RutaSonidoModificacionComandaColumn) = value
+                Me("RutaSonidoModificacionComanda") = value
             End Set
         End Property
 
         Public Property MostrarResumen() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.MostrarResumenColumn),Boolean)
+                Return CType(Me("MostrarResumen"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.MostrarResumenColumn) = value
+                Me("MostrarResumen") = value
             End Set
         End Property
 
         Public Property ExpandirResumen() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ExpandirResumenColumn),Boolean)
+                Return CType(Me("ExpandirResumen"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ExpandirResumenColumn) = value
+                Me("ExpandirResumen") = value
             End Set
         End Property
 
         Public Property RutaSonidoAviso() As String
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.RutaSonidoAvisoColumn),String)
+                Return CType(Me("RutaSonidoAviso"),String)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.RutaSonidoAvisoColumn) = value
+                Me("RutaSonidoAviso") = value
             End Set
         End Property
 
         Public Property ColorPorNivel() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ColorPorNivelColumn),Boolean)
+                Return CType(Me("ColorPorNivel"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ColorPorNivelColumn) = value
+                Me("ColorPorNivel") = value
             End Set
         End Property
 
         Public Property ColorPorNivelEnSublineas() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ColorPorNivelEnSublineasColumn),Boolean)
+                Return CType(Me("ColorPorNivelEnSublineas"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ColorPorNivelEnSublineasColumn) = value
+                Me("ColorPorNivelEnSublineas") = value
             End Set
         End Property
 
         Public Property MostrarCabeceraDeNivel() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.MostrarCabeceraDeNivelColumn),Boolean)
+                Return CType(Me("MostrarCabeceraDeNivel"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.MostrarCabeceraDeNivelColumn) = value
+                Me("MostrarCabeceraDeNivel") = value
             End Set
         End Property
 
         Public Property MostrarEmpleadoApertura() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.MostrarEmpleadoAperturaColumn),Boolean)
+                Return CType(Me("MostrarEmpleadoApertura"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.MostrarEmpleadoAperturaColumn) = value
+                Me("MostrarEmpleadoApertura") = value
             End Set
         End Property
 
         Public Property TipoNumeracionesVisibles() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.TipoNumeracionesVisiblesColumn),Integer)
+                Return CType(Me("TipoNumeracionesVisibles"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.TipoNumeracionesVisiblesColumn) = value
+                Me("TipoNumeracionesVisibles") = value
             End Set
         End Property
 
         Public Property AvisosTPVTipo() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.AvisosTPVTipoColumn),Integer)
+                Return CType(Me("AvisosTPVTipo"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.AvisosTPVTipoColumn) = value
+                Me("AvisosTPVTipo") = value
             End Set
         End Property
 
         Public Property EstadoLineaCantada() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.EstadoLineaCantadaColumn),Boolean)
+                Return CType(Me("EstadoLineaCantada"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.EstadoLineaCantadaColumn) = value
+                Me("EstadoLineaCantada") = value
             End Set
         End Property
 
         Public Property MostrarNoCantadasEnResumen() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.MostrarNoCantadasEnResumenColumn),Boolean)
+                Return CType(Me("MostrarNoCantadasEnResumen"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.MostrarNoCantadasEnResumenColumn) = value
+                Me("MostrarNoCantadasEnResumen") = value
             End Set
         End Property
 
         Public Property NumFilasEnPantalla() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.NumFilasEnPantallaColumn),Integer)
+                Return CType(Me("NumFilasEnPantalla"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.NumFilasEnPantallaColumn) = value
+                Me("NumFilasEnPantalla") = value
             End Set
         End Property
 
         Public Property NumColumnasEnPantalla() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.NumColumnasEnPantallaColumn),Integer)
+                Return CType(Me("NumColumnasEnPantalla"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.NumColumnasEnPantallaColumn) = value
+                Me("NumColumnasEnPantalla") = value
             End Set
         End Property
 
         Public Property AvisosTPVEmpleado() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.AvisosTPVEmpleadoColumn),Integer)
+                Return CType(Me("AvisosTPVEmpleado"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.AvisosTPVEmpleadoColumn) = value
+                Me("AvisosTPVEmpleado") = value
             End Set
         End Property
 
         Public Property AlReestablecerLinea() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.AlReestablecerLineaColumn),Integer)
+                Return CType(Me("AlReestablecerLinea"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.AlReestablecerLineaColumn) = value
+                Me("AlReestablecerLinea") = value
             End Set
         End Property
 
         Public Property NombreParaTPV() As String
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.NombreParaTPVColumn),String)
+                Return CType(Me("NombreParaTPV"),String)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.NombreParaTPVColumn) = value
+                Me("NombreParaTPV") = value
             End Set
         End Property
 
         Public Property AutoscrollComandaRemota() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.AutoscrollComandaRemotaColumn),Boolean)
+                Return CType(Me("AutoscrollComandaRemota"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.AutoscrollComandaRemotaColumn) = value
+                Me("AutoscrollComandaRemota") = value
             End Set
         End Property
 
         Public Property ComandaRedondeada() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ComandaRedondeadaColumn),Boolean)
+                Return CType(Me("ComandaRedondeada"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ComandaRedondeadaColumn) = value
+                Me("ComandaRedondeada") = value
             End Set
         End Property
 
         Public Property LineasVaciasEnResumen() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.LineasVaciasEnResumenColumn),Boolean)
+                Return CType(Me("LineasVaciasEnResumen"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.LineasVaciasEnResumenColumn) = value
+                Me("LineasVaciasEnResumen") = value
             End Set
         End Property
 
         Public Property AutoscrollTipo() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.AutoscrollTipoColumn),Integer)
+                Return CType(Me("AutoscrollTipo"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.AutoscrollTipoColumn) = value
+                Me("AutoscrollTipo") = value
             End Set
         End Property
 
         Public Property TipoLineaComandaVisual() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.TipoLineaComandaVisualColumn),Integer)
+                Return CType(Me("TipoLineaComandaVisual"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.TipoLineaComandaVisualColumn) = value
+                Me("TipoLineaComandaVisual") = value
             End Set
         End Property
 
         Public Property NivelesMostrados() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.NivelesMostradosColumn),Integer)
+                Return CType(Me("NivelesMostrados"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.NivelesMostradosColumn) = value
+                Me("NivelesMostrados") = value
             End Set
         End Property
 
         Public Property ColorFondoComanda() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ColorFondoComandaColumn),Integer)
+                Return CType(Me("ColorFondoComanda"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ColorFondoComandaColumn) = value
+                Me("ColorFondoComanda") = value
             End Set
         End Property
 
         Public Property ColorFondoResumen() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ColorFondoResumenColumn),Integer)
+                Return CType(Me("ColorFondoResumen"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ColorFondoResumenColumn) = value
+                Me("ColorFondoResumen") = value
             End Set
         End Property
 
         Public Property ComandasBarra_MonitorEntregas() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ComandasBarra_MonitorEntregasColumn),Boolean)
+                Return CType(Me("ComandasBarra_MonitorEntregas"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ComandasBarra_MonitorEntregasColumn) = value
+                Me("ComandasBarra_MonitorEntregas") = value
             End Set
         End Property
 
         Public Property ComandasMesas_MonitorEntregas() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ComandasMesas_MonitorEntregasColumn),Boolean)
+                Return CType(Me("ComandasMesas_MonitorEntregas"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ComandasMesas_MonitorEntregasColumn) = value
+                Me("ComandasMesas_MonitorEntregas") = value
             End Set
         End Property
 
         Public Property ComandasSDO_MonitorEntregas() As Boolean
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ComandasSDO_MonitorEntregasColumn),Boolean)
+                Return CType(Me("ComandasSDO_MonitorEntregas"),Boolean)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ComandasSDO_MonitorEntregasColumn) = value
+                Me("ComandasSDO_MonitorEntregas") = value
             End Set
         End Property
 
         Public Property ComportamientoAlServirUltimaLinea() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.ComportamientoAlServirUltimaLineaColumn),Integer)
+                Return CType(Me("ComportamientoAlServirUltimaLinea"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.ComportamientoAlServirUltimaLineaColumn) = value
+                Me("ComportamientoAlServirUltimaLinea") = value
             End Set
         End Property
 
         Public Property IdPantalla() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.IdPantallaColumn),Integer)
+                Return CType(Me("IdPantalla"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.IdPantallaColumn) = value
+                Me("IdPantalla") = value
             End Set
         End Property
 
         Public Property XXX() As Integer
             Get
-                Return CType(Me(Me.tableConfiguracionMonitor.XXXColumn),Integer)
+                Return CType(Me("XXX"),Integer)
             End Get
             Set
-                Me(Me.tableConfiguracionMonitor.XXXColumn) = value
+                Me("XXX") = value
             End Set
         End Property
 
-    End Class
-
-    Public Class ConfiguracionMonitorRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ConfiguracionMonitorRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ConfiguracionMonitorRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ConfiguracionMonitorRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class NivelPlatosRow
@@ -10062,39 +7131,13 @@ Partial Public Class DsConfigCocina
 
         Public Property Activa() As Boolean
             Get
-                Return CType(Me(Me.tableConexiones.ActivaColumn),Boolean)
+                Return CType(Me("Activa"),Boolean)
             End Get
             Set
-                Me(Me.tableConexiones.ActivaColumn) = value
+                Me("Activa") = value
             End Set
         End Property
 
-    End Class
-
-    Public Class ConexionesRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ConexionesRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ConexionesRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ConexionesRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class DtCoDescRow
@@ -10125,32 +7168,6 @@ Partial Public Class DsConfigCocina
             End Set
         End Property
 
-    End Class
-
-    Public Class DtCoDescRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As DtCoDescRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As DtCoDescRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As DtCoDescRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class
@@ -10221,87 +7238,14 @@ Partial Public Class DsImpresoras
         End If
     End Sub
 
-    Private Function ShouldSerializeImpresoras() As Boolean
-        Return False
-    End Function
-
-    Public Delegate Sub ImpresorasRowChangeEventHandler(ByVal sender As Object, ByVal e As ImpresorasRowChangeEvent)
-
     <Global.System.Serializable()>  _
     Partial Public Class ImpresorasDataTable
         Inherits Global.System.Data.TypedTableBase(Of ImpresorasRow)
 
         Private columnCodigo As Global.System.Data.DataColumn
-
         Private columnNombre As Global.System.Data.DataColumn
-
-        Private columnAsignacion As Global.System.Data.DataColumn
-
-        Private columnAncho_Expandido As Global.System.Data.DataColumn
-
-        Private columnAncho_Caracteres As Global.System.Data.DataColumn
-
-        Private columnUsar_Caracteres_Control As Global.System.Data.DataColumn
-
-        Private columnCaracteres_Display As Global.System.Data.DataColumn
-
-        Private columnSecuencia_Inicio1 As Global.System.Data.DataColumn
-
-        Private columnSecuencia_Inicio2 As Global.System.Data.DataColumn
-
-        Private columnActivar_Letra_Alta As Global.System.Data.DataColumn
-
-        Private columnCancelar_Letra_Alta As Global.System.Data.DataColumn
-
-        Private columnActivar_Expandida As Global.System.Data.DataColumn
-
-        Private columnCancelar_Expandida As Global.System.Data.DataColumn
-
-        Private columnActivar_Color_Rojo As Global.System.Data.DataColumn
-
-        Private columnCancelar_Color_Rojo As Global.System.Data.DataColumn
-
-        Private columnActivar_SlipPrinter As Global.System.Data.DataColumn
-
-        Private columnCancelar_SlipPrinter As Global.System.Data.DataColumn
-
-        Private columnLiberacion_Papel As Global.System.Data.DataColumn
-
-        Private columnImpresion_Logo As Global.System.Data.DataColumn
-
-        Private columnEsp_Cinta_Control As Global.System.Data.DataColumn
-
-        Private columnApertura_Cajon As Global.System.Data.DataColumn
-
-        Private columnInicializar_Impresora As Global.System.Data.DataColumn
-
-        Private columnActivar_Display As Global.System.Data.DataColumn
-
-        Private columnCancelar_Display As Global.System.Data.DataColumn
-
-        Private columnBorrar_Display As Global.System.Data.DataColumn
-
-        Private columnCorte_Papel As Global.System.Data.DataColumn
-
-        Private columnTipo_Letra_Inicial As Global.System.Data.DataColumn
-
-        Private columnActivar_Papel As Global.System.Data.DataColumn
-
-        Private columnSalto_Lineas As Global.System.Data.DataColumn
-
-        Private columnExpulsion_Papel_Slip As Global.System.Data.DataColumn
-
-        Private columnLineas_Salto_Final As Global.System.Data.DataColumn
-
-        Private columnActivar_Negrita As Global.System.Data.DataColumn
-
-        Private columnCancelar_Negrita As Global.System.Data.DataColumn
-
         Private columnPFN_Tipo As Global.System.Data.DataColumn
-
         Private columnPFN_Identificador As Global.System.Data.DataColumn
-
-        Private columnCodigo_pagina_caracteres As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -10309,27 +7253,6 @@ Partial Public Class DsImpresoras
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
@@ -10341,192 +7264,6 @@ Partial Public Class DsImpresoras
         Public ReadOnly Property NombreColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnNombre
-            End Get
-        End Property
-
-        Public ReadOnly Property AsignacionColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAsignacion
-            End Get
-        End Property
-
-        Public ReadOnly Property Ancho_ExpandidoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAncho_Expandido
-            End Get
-        End Property
-
-        Public ReadOnly Property Ancho_CaracteresColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnAncho_Caracteres
-            End Get
-        End Property
-
-        Public ReadOnly Property Usar_Caracteres_ControlColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnUsar_Caracteres_Control
-            End Get
-        End Property
-
-        Public ReadOnly Property Caracteres_DisplayColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCaracteres_Display
-            End Get
-        End Property
-
-        Public ReadOnly Property Secuencia_Inicio1Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSecuencia_Inicio1
-            End Get
-        End Property
-
-        Public ReadOnly Property Secuencia_Inicio2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSecuencia_Inicio2
-            End Get
-        End Property
-
-        Public ReadOnly Property Activar_Letra_AltaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActivar_Letra_Alta
-            End Get
-        End Property
-
-        Public ReadOnly Property Cancelar_Letra_AltaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCancelar_Letra_Alta
-            End Get
-        End Property
-
-        Public ReadOnly Property Activar_ExpandidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActivar_Expandida
-            End Get
-        End Property
-
-        Public ReadOnly Property Cancelar_ExpandidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCancelar_Expandida
-            End Get
-        End Property
-
-        Public ReadOnly Property Activar_Color_RojoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActivar_Color_Rojo
-            End Get
-        End Property
-
-        Public ReadOnly Property Cancelar_Color_RojoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCancelar_Color_Rojo
-            End Get
-        End Property
-
-        Public ReadOnly Property Activar_SlipPrinterColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActivar_SlipPrinter
-            End Get
-        End Property
-
-        Public ReadOnly Property Cancelar_SlipPrinterColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCancelar_SlipPrinter
-            End Get
-        End Property
-
-        Public ReadOnly Property Liberacion_PapelColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLiberacion_Papel
-            End Get
-        End Property
-
-        Public ReadOnly Property Impresion_LogoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnImpresion_Logo
-            End Get
-        End Property
-
-        Public ReadOnly Property Esp_Cinta_ControlColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEsp_Cinta_Control
-            End Get
-        End Property
-
-        Public ReadOnly Property Apertura_CajonColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnApertura_Cajon
-            End Get
-        End Property
-
-        Public ReadOnly Property Inicializar_ImpresoraColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnInicializar_Impresora
-            End Get
-        End Property
-
-        Public ReadOnly Property Activar_DisplayColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActivar_Display
-            End Get
-        End Property
-
-        Public ReadOnly Property Cancelar_DisplayColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCancelar_Display
-            End Get
-        End Property
-
-        Public ReadOnly Property Borrar_DisplayColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnBorrar_Display
-            End Get
-        End Property
-
-        Public ReadOnly Property Corte_PapelColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCorte_Papel
-            End Get
-        End Property
-
-        Public ReadOnly Property Tipo_Letra_InicialColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTipo_Letra_Inicial
-            End Get
-        End Property
-
-        Public ReadOnly Property Activar_PapelColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActivar_Papel
-            End Get
-        End Property
-
-        Public ReadOnly Property Salto_LineasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnSalto_Lineas
-            End Get
-        End Property
-
-        Public ReadOnly Property Expulsion_Papel_SlipColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnExpulsion_Papel_Slip
-            End Get
-        End Property
-
-        Public ReadOnly Property Lineas_Salto_FinalColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnLineas_Salto_Final
-            End Get
-        End Property
-
-        Public ReadOnly Property Activar_NegritaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnActivar_Negrita
-            End Get
-        End Property
-
-        Public ReadOnly Property Cancelar_NegritaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCancelar_Negrita
             End Get
         End Property
 
@@ -10542,12 +7279,6 @@ Partial Public Class DsImpresoras
             End Get
         End Property
 
-        Public ReadOnly Property Codigo_pagina_caracteresColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnCodigo_pagina_caracteres
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -10560,26 +7291,6 @@ Partial Public Class DsImpresoras
                 Return CType(Me.Rows(index),ImpresorasRow)
             End Get
         End Property
-
-        Public Event ImpresorasRowChanging As ImpresorasRowChangeEventHandler
-
-        Public Event ImpresorasRowChanged As ImpresorasRowChangeEventHandler
-
-        Public Event ImpresorasRowDeleting As ImpresorasRowChangeEventHandler
-
-        Public Event ImpresorasRowDeleted As ImpresorasRowChangeEventHandler
-
-        Public Overloads Sub AddImpresorasRow(ByVal row As ImpresorasRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddImpresorasRow(ByVal Codigo As Decimal, ByVal Nombre As String, ByVal Asignacion As String, ByVal Ancho_Expandido As Decimal, ByVal Ancho_Caracteres As Decimal, ByVal Usar_Caracteres_Control As Boolean, ByVal Caracteres_Display As Decimal, ByVal Secuencia_Inicio1 As String, ByVal Secuencia_Inicio2 As String, ByVal Activar_Letra_Alta As String, ByVal Cancelar_Letra_Alta As String, ByVal Activar_Expandida As String, ByVal Cancelar_Expandida As String, ByVal Activar_Color_Rojo As String, ByVal Cancelar_Color_Rojo As String, ByVal Activar_SlipPrinter As String, ByVal Cancelar_SlipPrinter As String, ByVal Liberacion_Papel As String, ByVal Impresion_Logo As String, ByVal Esp_Cinta_Control As String, ByVal Apertura_Cajon As String, ByVal Inicializar_Impresora As String, ByVal Activar_Display As String, ByVal Cancelar_Display As String, ByVal Borrar_Display As String, ByVal Corte_Papel As String, ByVal Tipo_Letra_Inicial As String, ByVal Activar_Papel As String, ByVal Salto_Lineas As String, ByVal Expulsion_Papel_Slip As String, ByVal Lineas_Salto_Final As String, ByVal Activar_Negrita As String, ByVal Cancelar_Negrita As String, ByVal PFN_Tipo As Integer, ByVal PFN_Identificador As String, ByVal Codigo_pagina_caracteres As Decimal) As ImpresorasRow
-            Dim rowImpresorasRow As ImpresorasRow = CType(Me.NewRow,ImpresorasRow)
-            Dim columnValuesArray() As Object = New Object() {Codigo, Nombre, Asignacion, Ancho_Expandido, Ancho_Caracteres, Usar_Caracteres_Control, Caracteres_Display, Secuencia_Inicio1, Secuencia_Inicio2, Activar_Letra_Alta, Cancelar_Letra_Alta, Activar_Expandida, Cancelar_Expandida, Activar_Color_Rojo, Cancelar_Color_Rojo, Activar_SlipPrinter, Cancelar_SlipPrinter, Liberacion_Papel, Impresion_Logo, Esp_Cinta_Control, Apertura_Cajon, Inicializar_Impresora, Activar_Display, Cancelar_Display, Borrar_Display, Corte_Papel, Tipo_Letra_Inicial, Activar_Papel, Salto_Lineas, Expulsion_Papel_Slip, Lineas_Salto_Final, Activar_Negrita, Cancelar_Negrita, PFN_Tipo, PFN_Identificador, Codigo_pagina_caracteres}
-            rowImpresorasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowImpresorasRow)
-            Return rowImpresorasRow
-        End Function
 
         Public Function FindByCodigo(ByVal Codigo As Decimal) As ImpresorasRow
             Return CType(Me.Rows.Find(New Object() {Codigo}),ImpresorasRow)
@@ -10598,40 +7309,8 @@ Partial Public Class DsImpresoras
         Friend Sub InitVars()
             Me.columnCodigo = MyBase.Columns("Codigo")
             Me.columnNombre = MyBase.Columns("Nombre")
-            Me.columnAsignacion = MyBase.Columns("Asignacion")
-            Me.columnAncho_Expandido = MyBase.Columns("Ancho_Expandido")
-            Me.columnAncho_Caracteres = MyBase.Columns("Ancho_Caracteres")
-            Me.columnUsar_Caracteres_Control = MyBase.Columns("Usar_Caracteres_Control")
-            Me.columnCaracteres_Display = MyBase.Columns("Caracteres_Display")
-            Me.columnSecuencia_Inicio1 = MyBase.Columns("Secuencia_Inicio1")
-            Me.columnSecuencia_Inicio2 = MyBase.Columns("Secuencia_Inicio2")
-            Me.columnActivar_Letra_Alta = MyBase.Columns("Activar_Letra_Alta")
-            Me.columnCancelar_Letra_Alta = MyBase.Columns("Cancelar_Letra_Alta")
-            Me.columnActivar_Expandida = MyBase.Columns("Activar_Expandida")
-            Me.columnCancelar_Expandida = MyBase.Columns("Cancelar_Expandida")
-            Me.columnActivar_Color_Rojo = MyBase.Columns("Activar_Color_Rojo")
-            Me.columnCancelar_Color_Rojo = MyBase.Columns("Cancelar_Color_Rojo")
-            Me.columnActivar_SlipPrinter = MyBase.Columns("Activar_SlipPrinter")
-            Me.columnCancelar_SlipPrinter = MyBase.Columns("Cancelar_SlipPrinter")
-            Me.columnLiberacion_Papel = MyBase.Columns("Liberacion_Papel")
-            Me.columnImpresion_Logo = MyBase.Columns("Impresion_Logo")
-            Me.columnEsp_Cinta_Control = MyBase.Columns("Esp_Cinta_Control")
-            Me.columnApertura_Cajon = MyBase.Columns("Apertura_Cajon")
-            Me.columnInicializar_Impresora = MyBase.Columns("Inicializar_Impresora")
-            Me.columnActivar_Display = MyBase.Columns("Activar_Display")
-            Me.columnCancelar_Display = MyBase.Columns("Cancelar_Display")
-            Me.columnBorrar_Display = MyBase.Columns("Borrar_Display")
-            Me.columnCorte_Papel = MyBase.Columns("Corte_Papel")
-            Me.columnTipo_Letra_Inicial = MyBase.Columns("Tipo_Letra_Inicial")
-            Me.columnActivar_Papel = MyBase.Columns("Activar_Papel")
-            Me.columnSalto_Lineas = MyBase.Columns("Salto_Lineas")
-            Me.columnExpulsion_Papel_Slip = MyBase.Columns("Expulsion_Papel_Slip")
-            Me.columnLineas_Salto_Final = MyBase.Columns("Lineas_Salto_Final")
-            Me.columnActivar_Negrita = MyBase.Columns("Activar_Negrita")
-            Me.columnCancelar_Negrita = MyBase.Columns("Cancelar_Negrita")
             Me.columnPFN_Tipo = MyBase.Columns("PFN_Tipo")
             Me.columnPFN_Identificador = MyBase.Columns("PFN_Identificador")
-            Me.columnCodigo_pagina_caracteres = MyBase.Columns("Codigo_pagina_caracteres")
         End Sub
 
         Private Sub InitClass()
@@ -10639,116 +7318,80 @@ Partial Public Class DsImpresoras
             MyBase.Columns.Add(Me.columnCodigo)
             Me.columnNombre = New Global.System.Data.DataColumn("Nombre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNombre)
-            Me.columnAsignacion = New Global.System.Data.DataColumn("Asignacion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAsignacion)
-            Me.columnAncho_Expandido = New Global.System.Data.DataColumn("Ancho_Expandido", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAncho_Expandido)
-            Me.columnAncho_Caracteres = New Global.System.Data.DataColumn("Ancho_Caracteres", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnAncho_Caracteres)
-            Me.columnUsar_Caracteres_Control = New Global.System.Data.DataColumn("Usar_Caracteres_Control", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUsar_Caracteres_Control)
-            Me.columnCaracteres_Display = New Global.System.Data.DataColumn("Caracteres_Display", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCaracteres_Display)
-            Me.columnSecuencia_Inicio1 = New Global.System.Data.DataColumn("Secuencia_Inicio1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSecuencia_Inicio1)
-            Me.columnSecuencia_Inicio2 = New Global.System.Data.DataColumn("Secuencia_Inicio2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSecuencia_Inicio2)
-            Me.columnActivar_Letra_Alta = New Global.System.Data.DataColumn("Activar_Letra_Alta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActivar_Letra_Alta)
-            Me.columnCancelar_Letra_Alta = New Global.System.Data.DataColumn("Cancelar_Letra_Alta", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCancelar_Letra_Alta)
-            Me.columnActivar_Expandida = New Global.System.Data.DataColumn("Activar_Expandida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActivar_Expandida)
-            Me.columnCancelar_Expandida = New Global.System.Data.DataColumn("Cancelar_Expandida", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCancelar_Expandida)
-            Me.columnActivar_Color_Rojo = New Global.System.Data.DataColumn("Activar_Color_Rojo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActivar_Color_Rojo)
-            Me.columnCancelar_Color_Rojo = New Global.System.Data.DataColumn("Cancelar_Color_Rojo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCancelar_Color_Rojo)
-            Me.columnActivar_SlipPrinter = New Global.System.Data.DataColumn("Activar_SlipPrinter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActivar_SlipPrinter)
-            Me.columnCancelar_SlipPrinter = New Global.System.Data.DataColumn("Cancelar_SlipPrinter", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCancelar_SlipPrinter)
-            Me.columnLiberacion_Papel = New Global.System.Data.DataColumn("Liberacion_Papel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLiberacion_Papel)
-            Me.columnImpresion_Logo = New Global.System.Data.DataColumn("Impresion_Logo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnImpresion_Logo)
-            Me.columnEsp_Cinta_Control = New Global.System.Data.DataColumn("Esp_Cinta_Control", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEsp_Cinta_Control)
-            Me.columnApertura_Cajon = New Global.System.Data.DataColumn("Apertura_Cajon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnApertura_Cajon)
-            Me.columnInicializar_Impresora = New Global.System.Data.DataColumn("Inicializar_Impresora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnInicializar_Impresora)
-            Me.columnActivar_Display = New Global.System.Data.DataColumn("Activar_Display", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActivar_Display)
-            Me.columnCancelar_Display = New Global.System.Data.DataColumn("Cancelar_Display", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCancelar_Display)
-            Me.columnBorrar_Display = New Global.System.Data.DataColumn("Borrar_Display", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnBorrar_Display)
-            Me.columnCorte_Papel = New Global.System.Data.DataColumn("Corte_Papel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCorte_Papel)
-            Me.columnTipo_Letra_Inicial = New Global.System.Data.DataColumn("Tipo_Letra_Inicial", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTipo_Letra_Inicial)
-            Me.columnActivar_Papel = New Global.System.Data.DataColumn("Activar_Papel", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActivar_Papel)
-            Me.columnSalto_Lineas = New Global.System.Data.DataColumn("Salto_Lineas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnSalto_Lineas)
-            Me.columnExpulsion_Papel_Slip = New Global.System.Data.DataColumn("Expulsion_Papel_Slip", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnExpulsion_Papel_Slip)
-            Me.columnLineas_Salto_Final = New Global.System.Data.DataColumn("Lineas_Salto_Final", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnLineas_Salto_Final)
-            Me.columnActivar_Negrita = New Global.System.Data.DataColumn("Activar_Negrita", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnActivar_Negrita)
-            Me.columnCancelar_Negrita = New Global.System.Data.DataColumn("Cancelar_Negrita", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCancelar_Negrita)
+            MyBase.Columns.Add("Asignacion", GetType(String))
+            MyBase.Columns.Add("Ancho_Expandido", GetType(Decimal))
+            MyBase.Columns.Add("Ancho_Caracteres", GetType(Decimal))
+            MyBase.Columns.Add("Usar_Caracteres_Control", GetType(Boolean))
+            MyBase.Columns.Add("Caracteres_Display", GetType(Decimal))
+            MyBase.Columns.Add("Secuencia_Inicio1", GetType(String))
+            MyBase.Columns.Add("Secuencia_Inicio2", GetType(String))
+            MyBase.Columns.Add("Activar_Letra_Alta", GetType(String))
+            MyBase.Columns.Add("Cancelar_Letra_Alta", GetType(String))
+            MyBase.Columns.Add("Activar_Expandida", GetType(String))
+            MyBase.Columns.Add("Cancelar_Expandida", GetType(String))
+            MyBase.Columns.Add("Activar_Color_Rojo", GetType(String))
+            MyBase.Columns.Add("Cancelar_Color_Rojo", GetType(String))
+            MyBase.Columns.Add("Activar_SlipPrinter", GetType(String))
+            MyBase.Columns.Add("Cancelar_SlipPrinter", GetType(String))
+            MyBase.Columns.Add("Liberacion_Papel", GetType(String))
+            MyBase.Columns.Add("Impresion_Logo", GetType(String))
+            MyBase.Columns.Add("Esp_Cinta_Control", GetType(String))
+            MyBase.Columns.Add("Apertura_Cajon", GetType(String))
+            MyBase.Columns.Add("Inicializar_Impresora", GetType(String))
+            MyBase.Columns.Add("Activar_Display", GetType(String))
+            MyBase.Columns.Add("Cancelar_Display", GetType(String))
+            MyBase.Columns.Add("Borrar_Display", GetType(String))
+            MyBase.Columns.Add("Corte_Papel", GetType(String))
+            MyBase.Columns.Add("Tipo_Letra_Inicial", GetType(String))
+            MyBase.Columns.Add("Activar_Papel", GetType(String))
+            MyBase.Columns.Add("Salto_Lineas", GetType(String))
+            MyBase.Columns.Add("Expulsion_Papel_Slip", GetType(String))
+            MyBase.Columns.Add("Lineas_Salto_Final", GetType(String))
+            MyBase.Columns.Add("Activar_Negrita", GetType(String))
+            MyBase.Columns.Add("Cancelar_Negrita", GetType(String))
             Me.columnPFN_Tipo = New Global.System.Data.DataColumn("PFN_Tipo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPFN_Tipo)
             Me.columnPFN_Identificador = New Global.System.Data.DataColumn("PFN_Identificador", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnPFN_Identificador)
-            Me.columnCodigo_pagina_caracteres = New Global.System.Data.DataColumn("Codigo_pagina_caracteres", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnCodigo_pagina_caracteres)
+            MyBase.Columns.Add("Codigo_pagina_caracteres", GetType(Decimal))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, True))
             Me.columnCodigo.AllowDBNull = False
             Me.columnNombre.AllowDBNull = False
-            Me.columnAsignacion.AllowDBNull = False
-            Me.columnAncho_Expandido.AllowDBNull = False
-            Me.columnAncho_Caracteres.AllowDBNull = False
-            Me.columnUsar_Caracteres_Control.AllowDBNull = False
-            Me.columnCaracteres_Display.AllowDBNull = False
-            Me.columnSecuencia_Inicio1.AllowDBNull = False
-            Me.columnSecuencia_Inicio2.AllowDBNull = False
-            Me.columnActivar_Letra_Alta.AllowDBNull = False
-            Me.columnCancelar_Letra_Alta.AllowDBNull = False
-            Me.columnActivar_Expandida.AllowDBNull = False
-            Me.columnCancelar_Expandida.AllowDBNull = False
-            Me.columnActivar_Color_Rojo.AllowDBNull = False
-            Me.columnCancelar_Color_Rojo.AllowDBNull = False
-            Me.columnActivar_SlipPrinter.AllowDBNull = False
-            Me.columnCancelar_SlipPrinter.AllowDBNull = False
-            Me.columnLiberacion_Papel.AllowDBNull = False
-            Me.columnImpresion_Logo.AllowDBNull = False
-            Me.columnEsp_Cinta_Control.AllowDBNull = False
-            Me.columnApertura_Cajon.AllowDBNull = False
-            Me.columnInicializar_Impresora.AllowDBNull = False
-            Me.columnActivar_Display.AllowDBNull = False
-            Me.columnCancelar_Display.AllowDBNull = False
-            Me.columnBorrar_Display.AllowDBNull = False
-            Me.columnCorte_Papel.AllowDBNull = False
-            Me.columnTipo_Letra_Inicial.AllowDBNull = False
-            Me.columnActivar_Papel.AllowDBNull = False
-            Me.columnSalto_Lineas.AllowDBNull = False
-            Me.columnExpulsion_Papel_Slip.AllowDBNull = False
-            Me.columnLineas_Salto_Final.AllowDBNull = False
-            Me.columnActivar_Negrita.AllowDBNull = False
-            Me.columnCancelar_Negrita.AllowDBNull = False
+            MyBase.Columns("Asignacion").AllowDBNull = False
+            MyBase.Columns("Ancho_Expandido").AllowDBNull = False
+            MyBase.Columns("Ancho_Caracteres").AllowDBNull = False
+            MyBase.Columns("Usar_Caracteres_Control").AllowDBNull = False
+            MyBase.Columns("Caracteres_Display").AllowDBNull = False
+            MyBase.Columns("Secuencia_Inicio1").AllowDBNull = False
+            MyBase.Columns("Secuencia_Inicio2").AllowDBNull = False
+            MyBase.Columns("Activar_Letra_Alta").AllowDBNull = False
+            MyBase.Columns("Cancelar_Letra_Alta").AllowDBNull = False
+            MyBase.Columns("Activar_Expandida").AllowDBNull = False
+            MyBase.Columns("Cancelar_Expandida").AllowDBNull = False
+            MyBase.Columns("Activar_Color_Rojo").AllowDBNull = False
+            MyBase.Columns("Cancelar_Color_Rojo").AllowDBNull = False
+            MyBase.Columns("Activar_SlipPrinter").AllowDBNull = False
+            MyBase.Columns("Cancelar_SlipPrinter").AllowDBNull = False
+            MyBase.Columns("Liberacion_Papel").AllowDBNull = False
+            MyBase.Columns("Impresion_Logo").AllowDBNull = False
+            MyBase.Columns("Esp_Cinta_Control").AllowDBNull = False
+            MyBase.Columns("Apertura_Cajon").AllowDBNull = False
+            MyBase.Columns("Inicializar_Impresora").AllowDBNull = False
+            MyBase.Columns("Activar_Display").AllowDBNull = False
+            MyBase.Columns("Cancelar_Display").AllowDBNull = False
+            MyBase.Columns("Borrar_Display").AllowDBNull = False
+            MyBase.Columns("Corte_Papel").AllowDBNull = False
+            MyBase.Columns("Tipo_Letra_Inicial").AllowDBNull = False
+            MyBase.Columns("Activar_Papel").AllowDBNull = False
+            MyBase.Columns("Salto_Lineas").AllowDBNull = False
+            MyBase.Columns("Expulsion_Papel_Slip").AllowDBNull = False
+            MyBase.Columns("Lineas_Salto_Final").AllowDBNull = False
+            MyBase.Columns("Activar_Negrita").AllowDBNull = False
+            MyBase.Columns("Cancelar_Negrita").AllowDBNull = False
             Me.columnPFN_Tipo.AllowDBNull = False
             Me.columnPFN_Identificador.AllowDBNull = False
-            Me.columnCodigo_pagina_caracteres.AllowDBNull = False
+            MyBase.Columns("Codigo_pagina_caracteres").AllowDBNull = False
         End Sub
-
-        Public Function NewImpresorasRow() As ImpresorasRow
-            Return CType(Me.NewRow,ImpresorasRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ImpresorasRow(builder)
@@ -10757,30 +7400,6 @@ Partial Public Class DsImpresoras
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ImpresorasRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ImpresorasRowChanged(Me, New ImpresorasRowChangeEvent(CType(e.Row,ImpresorasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ImpresorasRowChanging(Me, New ImpresorasRowChangeEvent(CType(e.Row,ImpresorasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ImpresorasRowDeleted(Me, New ImpresorasRowChangeEvent(CType(e.Row,ImpresorasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ImpresorasRowDeleting(Me, New ImpresorasRowChangeEvent(CType(e.Row,ImpresorasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveImpresorasRow(ByVal row As ImpresorasRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -10814,280 +7433,280 @@ Partial Public Class DsImpresoras
 
         Public Property Asignacion() As String
             Get
-                Return CType(Me(Me.tableImpresoras.AsignacionColumn),String)
+                Return CType(Me("Asignacion"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.AsignacionColumn) = value
+                Me("Asignacion") = value
             End Set
         End Property
 
         Public Property Ancho_Expandido() As Decimal
             Get
-                Return CType(Me(Me.tableImpresoras.Ancho_ExpandidoColumn),Decimal)
+                Return CType(Me("Ancho_Expandido"),Decimal)
             End Get
             Set
-                Me(Me.tableImpresoras.Ancho_ExpandidoColumn) = value
+                Me("Ancho_Expandido") = value
             End Set
         End Property
 
         Public Property Ancho_Caracteres() As Decimal
             Get
-                Return CType(Me(Me.tableImpresoras.Ancho_CaracteresColumn),Decimal)
+                Return CType(Me("Ancho_Caracteres"),Decimal)
             End Get
             Set
-                Me(Me.tableImpresoras.Ancho_CaracteresColumn) = value
+                Me("Ancho_Caracteres") = value
             End Set
         End Property
 
         Public Property Usar_Caracteres_Control() As Boolean
             Get
-                Return CType(Me(Me.tableImpresoras.Usar_Caracteres_ControlColumn),Boolean)
+                Return CType(Me("Usar_Caracteres_Control"),Boolean)
             End Get
             Set
-                Me(Me.tableImpresoras.Usar_Caracteres_ControlColumn) = value
+                Me("Usar_Caracteres_Control") = value
             End Set
         End Property
 
         Public Property Caracteres_Display() As Decimal
             Get
-                Return CType(Me(Me.tableImpresoras.Caracteres_DisplayColumn),Decimal)
+                Return CType(Me("Caracteres_Display"),Decimal)
             End Get
             Set
-                Me(Me.tableImpresoras.Caracteres_DisplayColumn) = value
+                Me("Caracteres_Display") = value
             End Set
         End Property
 
         Public Property Secuencia_Inicio1() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Secuencia_Inicio1Column),String)
+                Return CType(Me("Secuencia_Inicio1"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Secuencia_Inicio1Column) = value
+                Me("Secuencia_Inicio1") = value
             End Set
         End Property
 
         Public Property Secuencia_Inicio2() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Secuencia_Inicio2Column),String)
+                Return CType(Me("Secuencia_Inicio2"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Secuencia_Inicio2Column) = value
+                Me("Secuencia_Inicio2") = value
             End Set
         End Property
 
         Public Property Activar_Letra_Alta() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Activar_Letra_AltaColumn),String)
+                Return CType(Me("Activar_Letra_Alta"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Activar_Letra_AltaColumn) = value
+                Me("Activar_Letra_Alta") = value
             End Set
         End Property
 
         Public Property Cancelar_Letra_Alta() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Cancelar_Letra_AltaColumn),String)
+                Return CType(Me("Cancelar_Letra_Alta"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Cancelar_Letra_AltaColumn) = value
+                Me("Cancelar_Letra_Alta") = value
             End Set
         End Property
 
         Public Property Activar_Expandida() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Activar_ExpandidaColumn),String)
+                Return CType(Me("Activar_Expandida"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Activar_ExpandidaColumn) = value
+                Me("Activar_Expandida") = value
             End Set
         End Property
 
         Public Property Cancelar_Expandida() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Cancelar_ExpandidaColumn),String)
+                Return CType(Me("Cancelar_Expandida"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Cancelar_ExpandidaColumn) = value
+                Me("Cancelar_Expandida") = value
             End Set
         End Property
 
         Public Property Activar_Color_Rojo() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Activar_Color_RojoColumn),String)
+                Return CType(Me("Activar_Color_Rojo"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Activar_Color_RojoColumn) = value
+                Me("Activar_Color_Rojo") = value
             End Set
         End Property
 
         Public Property Cancelar_Color_Rojo() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Cancelar_Color_RojoColumn),String)
+                Return CType(Me("Cancelar_Color_Rojo"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Cancelar_Color_RojoColumn) = value
+                Me("Cancelar_Color_Rojo") = value
             End Set
         End Property
 
         Public Property Activar_SlipPrinter() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Activar_SlipPrinterColumn),String)
+                Return CType(Me("Activar_SlipPrinter"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Activar_SlipPrinterColumn) = value
+                Me("Activar_SlipPrinter") = value
             End Set
         End Property
 
         Public Property Cancelar_SlipPrinter() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Cancelar_SlipPrinterColumn),String)
+                Return CType(Me("Cancelar_SlipPrinter"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Cancelar_SlipPrinterColumn) = value
+                Me("Cancelar_SlipPrinter") = value
             End Set
         End Property
 
         Public Property Liberacion_Papel() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Liberacion_PapelColumn),String)
+                Return CType(Me("Liberacion_Papel"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Liberacion_PapelColumn) = value
+                Me("Liberacion_Papel") = value
             End Set
         End Property
 
         Public Property Impresion_Logo() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Impresion_LogoColumn),String)
+                Return CType(Me("Impresion_Logo"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Impresion_LogoColumn) = value
+                Me("Impresion_Logo") = value
             End Set
         End Property
 
         Public Property Esp_Cinta_Control() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Esp_Cinta_ControlColumn),String)
+                Return CType(Me("Esp_Cinta_Control"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Esp_Cinta_ControlColumn) = value
+                Me("Esp_Cinta_Control") = value
             End Set
         End Property
 
         Public Property Apertura_Cajon() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Apertura_CajonColumn),String)
+                Return CType(Me("Apertura_Cajon"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Apertura_CajonColumn) = value
+                Me("Apertura_Cajon") = value
             End Set
         End Property
 
         Public Property Inicializar_Impresora() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Inicializar_ImpresoraColumn),String)
+                Return CType(Me("Inicializar_Impresora"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Inicializar_ImpresoraColumn) = value
+                Me("Inicializar_Impresora") = value
             End Set
         End Property
 
         Public Property Activar_Display() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Activar_DisplayColumn),String)
+                Return CType(Me("Activar_Display"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Activar_DisplayColumn) = value
+                Me("Activar_Display") = value
             End Set
         End Property
 
         Public Property Cancelar_Display() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Cancelar_DisplayColumn),String)
+                Return CType(Me("Cancelar_Display"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Cancelar_DisplayColumn) = value
+                Me("Cancelar_Display") = value
             End Set
         End Property
 
         Public Property Borrar_Display() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Borrar_DisplayColumn),String)
+                Return CType(Me("Borrar_Display"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Borrar_DisplayColumn) = value
+                Me("Borrar_Display") = value
             End Set
         End Property
 
         Public Property Corte_Papel() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Corte_PapelColumn),String)
+                Return CType(Me("Corte_Papel"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Corte_PapelColumn) = value
+                Me("Corte_Papel") = value
             End Set
         End Property
 
         Public Property Tipo_Letra_Inicial() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Tipo_Letra_InicialColumn),String)
+                Return CType(Me("Tipo_Letra_Inicial"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Tipo_Letra_InicialColumn) = value
+                Me("Tipo_Letra_Inicial") = value
             End Set
         End Property
 
         Public Property Activar_Papel() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Activar_PapelColumn),String)
+                Return CType(Me("Activar_Papel"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Activar_PapelColumn) = value
+                Me("Activar_Papel") = value
             End Set
         End Property
 
         Public Property Salto_Lineas() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Salto_LineasColumn),String)
+                Return CType(Me("Salto_Lineas"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Salto_LineasColumn) = value
+                Me("Salto_Lineas") = value
             End Set
         End Property
 
         Public Property Expulsion_Papel_Slip() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Expulsion_Papel_SlipColumn),String)
+                Return CType(Me("Expulsion_Papel_Slip"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Expulsion_Papel_SlipColumn) = value
+                Me("Expulsion_Papel_Slip") = value
             End Set
         End Property
 
         Public Property Lineas_Salto_Final() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Lineas_Salto_FinalColumn),String)
+                Return CType(Me("Lineas_Salto_Final"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Lineas_Salto_FinalColumn) = value
+                Me("Lineas_Salto_Final") = value
             End Set
         End Property
 
         Public Property Activar_Negrita() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Activar_NegritaColumn),String)
+                Return CType(Me("Activar_Negrita"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Activar_NegritaColumn) = value
+                Me("Activar_Negrita") = value
             End Set
         End Property
 
         Public Property Cancelar_Negrita() As String
             Get
-                Return CType(Me(Me.tableImpresoras.Cancelar_NegritaColumn),String)
+                Return CType(Me("Cancelar_Negrita"),String)
             End Get
             Set
-                Me(Me.tableImpresoras.Cancelar_NegritaColumn) = value
+                Me("Cancelar_Negrita") = value
             End Set
         End Property
 
@@ -11111,39 +7730,13 @@ Partial Public Class DsImpresoras
 
         Public Property Codigo_pagina_caracteres() As Decimal
             Get
-                Return CType(Me(Me.tableImpresoras.Codigo_pagina_caracteresColumn),Decimal)
+                Return CType(Me("Codigo_pagina_caracteres"),Decimal)
             End Get
             Set
-                Me(Me.tableImpresoras.Codigo_pagina_caracteresColumn) = value
+                Me("Codigo_pagina_caracteres") = value
             End Set
         End Property
 
-    End Class
-
-    Public Class ImpresorasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ImpresorasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ImpresorasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ImpresorasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class
@@ -11228,24 +7821,11 @@ Partial Public Class DsImpresorasPorSalones
         End If
     End Sub
 
-    Private Function ShouldSerializeImpresorasPorSalones() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeImpresorasPorSalones_Lineas() As Boolean
-        Return False
-    End Function
-
-    Public Delegate Sub ImpresorasPorSalonesRowChangeEventHandler(ByVal sender As Object, ByVal e As ImpresorasPorSalonesRowChangeEvent)
-
-    Public Delegate Sub ImpresorasPorSalones_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As ImpresorasPorSalones_LineasRowChangeEvent)
-
     <Global.System.Serializable()>  _
     Partial Public Class ImpresorasPorSalonesDataTable
         Inherits Global.System.Data.TypedTableBase(Of ImpresorasPorSalonesRow)
 
         Private columnCodigo As Global.System.Data.DataColumn
-
         Private columnNombre As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -11254,27 +7834,6 @@ Partial Public Class DsImpresorasPorSalones
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
@@ -11301,26 +7860,6 @@ Partial Public Class DsImpresorasPorSalones
                 Return CType(Me.Rows(index),ImpresorasPorSalonesRow)
             End Get
         End Property
-
-        Public Event ImpresorasPorSalonesRowChanging As ImpresorasPorSalonesRowChangeEventHandler
-
-        Public Event ImpresorasPorSalonesRowChanged As ImpresorasPorSalonesRowChangeEventHandler
-
-        Public Event ImpresorasPorSalonesRowDeleting As ImpresorasPorSalonesRowChangeEventHandler
-
-        Public Event ImpresorasPorSalonesRowDeleted As ImpresorasPorSalonesRowChangeEventHandler
-
-        Public Overloads Sub AddImpresorasPorSalonesRow(ByVal row As ImpresorasPorSalonesRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddImpresorasPorSalonesRow(ByVal Codigo As Decimal, ByVal Nombre As String) As ImpresorasPorSalonesRow
-            Dim rowImpresorasPorSalonesRow As ImpresorasPorSalonesRow = CType(Me.NewRow,ImpresorasPorSalonesRow)
-            Dim columnValuesArray() As Object = New Object() {Codigo, Nombre}
-            rowImpresorasPorSalonesRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowImpresorasPorSalonesRow)
-            Return rowImpresorasPorSalonesRow
-        End Function
 
         Public Function FindByCodigo(ByVal Codigo As Decimal) As ImpresorasPorSalonesRow
             Return CType(Me.Rows.Find(New Object() {Codigo}),ImpresorasPorSalonesRow)
@@ -11351,10 +7890,6 @@ Partial Public Class DsImpresorasPorSalones
             Me.columnNombre.AllowDBNull = False
         End Sub
 
-        Public Function NewImpresorasPorSalonesRow() As ImpresorasPorSalonesRow
-            Return CType(Me.NewRow,ImpresorasPorSalonesRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ImpresorasPorSalonesRow(builder)
         End Function
@@ -11363,30 +7898,6 @@ Partial Public Class DsImpresorasPorSalones
             Return GetType(ImpresorasPorSalonesRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ImpresorasPorSalonesRowChanged(Me, New ImpresorasPorSalonesRowChangeEvent(CType(e.Row,ImpresorasPorSalonesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ImpresorasPorSalonesRowChanging(Me, New ImpresorasPorSalonesRowChangeEvent(CType(e.Row,ImpresorasPorSalonesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ImpresorasPorSalonesRowDeleted(Me, New ImpresorasPorSalonesRowChangeEvent(CType(e.Row,ImpresorasPorSalonesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ImpresorasPorSalonesRowDeleting(Me, New ImpresorasPorSalonesRowChangeEvent(CType(e.Row,ImpresorasPorSalonesRow), e.Action))
-        End Sub
-
-        Public Sub RemoveImpresorasPorSalonesRow(ByVal row As ImpresorasPorSalonesRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -11394,16 +7905,10 @@ Partial Public Class DsImpresorasPorSalones
         Inherits Global.System.Data.TypedTableBase(Of ImpresorasPorSalones_LineasRow)
 
         Private columnCodigo As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnSalon As Global.System.Data.DataColumn
-
         Private columnImpresora As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnDisenyo As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -11411,27 +7916,6 @@ Partial Public Class DsImpresorasPorSalones
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
@@ -11464,12 +7948,6 @@ Partial Public Class DsImpresorasPorSalones
             End Get
         End Property
 
-        Public ReadOnly Property DisenyoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnDisenyo
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -11482,26 +7960,6 @@ Partial Public Class DsImpresorasPorSalones
                 Return CType(Me.Rows(index),ImpresorasPorSalones_LineasRow)
             End Get
         End Property
-
-        Public Event ImpresorasPorSalones_LineasRowChanging As ImpresorasPorSalones_LineasRowChangeEventHandler
-
-        Public Event ImpresorasPorSalones_LineasRowChanged As ImpresorasPorSalones_LineasRowChangeEventHandler
-
-        Public Event ImpresorasPorSalones_LineasRowDeleting As ImpresorasPorSalones_LineasRowChangeEventHandler
-
-        Public Event ImpresorasPorSalones_LineasRowDeleted As ImpresorasPorSalones_LineasRowChangeEventHandler
-
-        Public Overloads Sub AddImpresorasPorSalones_LineasRow(ByVal row As ImpresorasPorSalones_LineasRow)
-            Me.Rows.Add(row)
-        End Sub
-
-        Public Overloads Function AddImpresorasPorSalones_LineasRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Salon As Decimal, ByVal Impresora As Decimal, ByVal Descripcion As String, ByVal Disenyo As String) As ImpresorasPorSalones_LineasRow
-            Dim rowImpresorasPorSalones_LineasRow As ImpresorasPorSalones_LineasRow = CType(Me.NewRow,ImpresorasPorSalones_LineasRow)
-            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Salon, Impresora, Descripcion, Disenyo}
-            rowImpresorasPorSalones_LineasRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowImpresorasPorSalones_LineasRow)
-            Return rowImpresorasPorSalones_LineasRow
-        End Function
 
         Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As ImpresorasPorSalones_LineasRow
             Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),ImpresorasPorSalones_LineasRow)
@@ -11523,7 +7981,6 @@ Partial Public Class DsImpresorasPorSalones
             Me.columnSalon = MyBase.Columns("Salon")
             Me.columnImpresora = MyBase.Columns("Impresora")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnDisenyo = MyBase.Columns("Disenyo")
         End Sub
 
         Private Sub InitClass()
@@ -11537,20 +7994,15 @@ Partial Public Class DsImpresorasPorSalones
             MyBase.Columns.Add(Me.columnImpresora)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnDisenyo = New Global.System.Data.DataColumn("Disenyo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnDisenyo)
+            MyBase.Columns.Add("Disenyo", GetType(String))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, True))
             Me.columnCodigo.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
             Me.columnSalon.AllowDBNull = False
             Me.columnImpresora.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnDisenyo.AllowDBNull = False
+            MyBase.Columns("Disenyo").AllowDBNull = False
         End Sub
-
-        Public Function NewImpresorasPorSalones_LineasRow() As ImpresorasPorSalones_LineasRow
-            Return CType(Me.NewRow,ImpresorasPorSalones_LineasRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New ImpresorasPorSalones_LineasRow(builder)
@@ -11559,30 +8011,6 @@ Partial Public Class DsImpresorasPorSalones
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(ImpresorasPorSalones_LineasRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent ImpresorasPorSalones_LineasRowChanged(Me, New ImpresorasPorSalones_LineasRowChangeEvent(CType(e.Row,ImpresorasPorSalones_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent ImpresorasPorSalones_LineasRowChanging(Me, New ImpresorasPorSalones_LineasRowChangeEvent(CType(e.Row,ImpresorasPorSalones_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent ImpresorasPorSalones_LineasRowDeleted(Me, New ImpresorasPorSalones_LineasRowChangeEvent(CType(e.Row,ImpresorasPorSalones_LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent ImpresorasPorSalones_LineasRowDeleting(Me, New ImpresorasPorSalones_LineasRowChangeEvent(CType(e.Row,ImpresorasPorSalones_LineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveImpresorasPorSalones_LineasRow(ByVal row As ImpresorasPorSalones_LineasRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -11614,32 +8042,6 @@ Partial Public Class DsImpresorasPorSalones
             End Set
         End Property
 
-    End Class
-
-    Public Class ImpresorasPorSalonesRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ImpresorasPorSalonesRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ImpresorasPorSalonesRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ImpresorasPorSalonesRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class ImpresorasPorSalones_LineasRow
@@ -11699,39 +8101,13 @@ Partial Public Class DsImpresorasPorSalones
 
         Public Property Disenyo() As String
             Get
-                Return CType(Me(Me.tableImpresorasPorSalones_Lineas.DisenyoColumn),String)
+                Return CType(Me("Disenyo"),String)
             End Get
             Set
-                Me(Me.tableImpresorasPorSalones_Lineas.DisenyoColumn) = value
+                Me("Disenyo") = value
             End Set
         End Property
 
-    End Class
-
-    Public Class ImpresorasPorSalones_LineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As ImpresorasPorSalones_LineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As ImpresorasPorSalones_LineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As ImpresorasPorSalones_LineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class
@@ -11834,48 +8210,14 @@ Partial Public Class DsHistorico
         End If
     End Sub
 
-    Private Function ShouldSerializeHistoricoComandas() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeHistoricoLineas() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeHistoricoSubLineas() As Boolean
-        Return False
-    End Function
-
-    Public Delegate Sub HistoricoComandasRowChangeEventHandler(ByVal sender As Object, ByVal e As HistoricoComandasRowChangeEvent)
-
-    Public Delegate Sub HistoricoLineasRowChangeEventHandler(ByVal sender As Object, ByVal e As HistoricoLineasRowChangeEvent)
-
-    Public Delegate Sub HistoricoSubLineasRowChangeEventHandler(ByVal sender As Object, ByVal e As HistoricoSubLineasRowChangeEvent)
-
     <Global.System.Serializable()>  _
     Partial Public Class HistoricoComandasDataTable
         Inherits Global.System.Data.TypedTableBase(Of HistoricoComandasRow)
 
         Private columnNumComandaHistorico As Global.System.Data.DataColumn
-
         Private columnTerminal As Global.System.Data.DataColumn
-
-        Private columnNum_Comanda As Global.System.Data.DataColumn
-
         Private columnSalon_Barra As Global.System.Data.DataColumn
-
-        Private columnNumeroReferencia As Global.System.Data.DataColumn
-
-        Private columnNombreSalon As Global.System.Data.DataColumn
-
-        Private columnNombreEmpleadoApertura As Global.System.Data.DataColumn
-
         Private columnComensales As Global.System.Data.DataColumn
-
-        Private columnFechaYHoraPrimeraLinea As Global.System.Data.DataColumn
-
-        Private columnFechaYHoraSalida As Global.System.Data.DataColumn
-
         Private columnTipo_Comanda As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -11884,27 +8226,6 @@ Partial Public Class DsHistorico
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property NumComandaHistoricoColumn() As Global.System.Data.DataColumn
@@ -11919,51 +8240,15 @@ Partial Public Class DsHistorico
             End Get
         End Property
 
-        Public ReadOnly Property Num_ComandaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNum_Comanda
-            End Get
-        End Property
-
         Public ReadOnly Property Salon_BarraColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSalon_Barra
             End Get
         End Property
 
-        Public ReadOnly Property NumeroReferenciaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumeroReferencia
-            End Get
-        End Property
-
-        Public ReadOnly Property NombreSalonColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNombreSalon
-            End Get
-        End Property
-
-        Public ReadOnly Property NombreEmpleadoAperturaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNombreEmpleadoApertura
-            End Get
-        End Property
-
         Public ReadOnly Property ComensalesColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnComensales
-            End Get
-        End Property
-
-        Public ReadOnly Property FechaYHoraPrimeraLineaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFechaYHoraPrimeraLinea
-            End Get
-        End Property
-
-        Public ReadOnly Property FechaYHoraSalidaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnFechaYHoraSalida
             End Get
         End Property
 
@@ -11986,14 +8271,6 @@ Partial Public Class DsHistorico
             End Get
         End Property
 
-        Public Event HistoricoComandasRowChanging As HistoricoComandasRowChangeEventHandler
-
-        Public Event HistoricoComandasRowChanged As HistoricoComandasRowChangeEventHandler
-
-        Public Event HistoricoComandasRowDeleting As HistoricoComandasRowChangeEventHandler
-
-        Public Event HistoricoComandasRowDeleted As HistoricoComandasRowChangeEventHandler
-
         Public Overloads Sub AddHistoricoComandasRow(ByVal row As HistoricoComandasRow)
             Me.Rows.Add(row)
         End Sub
@@ -12004,10 +8281,6 @@ Partial Public Class DsHistorico
             rowHistoricoComandasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowHistoricoComandasRow)
             Return rowHistoricoComandasRow
-        End Function
-
-        Public Function FindByNumComandaHistorico(ByVal NumComandaHistorico As Integer) As HistoricoComandasRow
-            Return CType(Me.Rows.Find(New Object() {NumComandaHistorico}),HistoricoComandasRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -12023,14 +8296,8 @@ Partial Public Class DsHistorico
         Friend Sub InitVars()
             Me.columnNumComandaHistorico = MyBase.Columns("NumComandaHistorico")
             Me.columnTerminal = MyBase.Columns("Terminal")
-            Me.columnNum_Comanda = MyBase.Columns("Num_Comanda")
             Me.columnSalon_Barra = MyBase.Columns("Salon_Barra")
-            Me.columnNumeroReferencia = MyBase.Columns("NumeroReferencia")
-            Me.columnNombreSalon = MyBase.Columns("NombreSalon")
-            Me.columnNombreEmpleadoApertura = MyBase.Columns("NombreEmpleadoApertura")
             Me.columnComensales = MyBase.Columns("Comensales")
-            Me.columnFechaYHoraPrimeraLinea = MyBase.Columns("FechaYHoraPrimeraLinea")
-            Me.columnFechaYHoraSalida = MyBase.Columns("FechaYHoraSalida")
             Me.columnTipo_Comanda = MyBase.Columns("Tipo_Comanda")
         End Sub
 
@@ -12039,41 +8306,31 @@ Partial Public Class DsHistorico
             MyBase.Columns.Add(Me.columnNumComandaHistorico)
             Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTerminal)
-            Me.columnNum_Comanda = New Global.System.Data.DataColumn("Num_Comanda", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNum_Comanda)
+            MyBase.Columns.Add("Num_Comanda", GetType(Decimal))
             Me.columnSalon_Barra = New Global.System.Data.DataColumn("Salon_Barra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSalon_Barra)
-            Me.columnNumeroReferencia = New Global.System.Data.DataColumn("NumeroReferencia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumeroReferencia)
-            Me.columnNombreSalon = New Global.System.Data.DataColumn("NombreSalon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNombreSalon)
-            Me.columnNombreEmpleadoApertura = New Global.System.Data.DataColumn("NombreEmpleadoApertura", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNombreEmpleadoApertura)
+            MyBase.Columns.Add("NumeroReferencia", GetType(Decimal))
+            MyBase.Columns.Add("NombreSalon", GetType(String))
+            MyBase.Columns.Add("NombreEmpleadoApertura", GetType(String))
             Me.columnComensales = New Global.System.Data.DataColumn("Comensales", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnComensales)
-            Me.columnFechaYHoraPrimeraLinea = New Global.System.Data.DataColumn("FechaYHoraPrimeraLinea", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnFechaYHoraPrimeraLinea)
-            Me.columnFechaYHoraSalida = New Global.System.Data.DataColumn("FechaYHoraSalida", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnFechaYHoraSalida)
+            MyBase.Columns.Add("FechaYHoraPrimeraLinea", GetType(Date))
+            MyBase.Columns.Add("FechaYHoraSalida", GetType(Date))
             Me.columnTipo_Comanda = New Global.System.Data.DataColumn("Tipo_Comanda", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Comanda)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNumComandaHistorico}, True))
             Me.columnNumComandaHistorico.AllowDBNull = False
             Me.columnTerminal.AllowDBNull = False
-            Me.columnNum_Comanda.AllowDBNull = False
+            MyBase.Columns("Num_Comanda").AllowDBNull = False
             Me.columnSalon_Barra.AllowDBNull = False
-            Me.columnNumeroReferencia.AllowDBNull = False
-            Me.columnNombreSalon.AllowDBNull = False
-            Me.columnNombreEmpleadoApertura.AllowDBNull = False
+            MyBase.Columns("NumeroReferencia").AllowDBNull = False
+            MyBase.Columns("NombreSalon").AllowDBNull = False
+            MyBase.Columns("NombreEmpleadoApertura").AllowDBNull = False
             Me.columnComensales.AllowDBNull = False
-            Me.columnFechaYHoraPrimeraLinea.AllowDBNull = False
-            Me.columnFechaYHoraSalida.AllowDBNull = False
+            MyBase.Columns("FechaYHoraPrimeraLinea").AllowDBNull = False
+            MyBase.Columns("FechaYHoraSalida").AllowDBNull = False
             Me.columnTipo_Comanda.AllowDBNull = False
         End Sub
-
-        Public Function NewHistoricoComandasRow() As HistoricoComandasRow
-            Return CType(Me.NewRow,HistoricoComandasRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New HistoricoComandasRow(builder)
@@ -12083,30 +8340,6 @@ Partial Public Class DsHistorico
             Return GetType(HistoricoComandasRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent HistoricoComandasRowChanged(Me, New HistoricoComandasRowChangeEvent(CType(e.Row,HistoricoComandasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent HistoricoComandasRowChanging(Me, New HistoricoComandasRowChangeEvent(CType(e.Row,HistoricoComandasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent HistoricoComandasRowDeleted(Me, New HistoricoComandasRowChangeEvent(CType(e.Row,HistoricoComandasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent HistoricoComandasRowDeleting(Me, New HistoricoComandasRowChangeEvent(CType(e.Row,HistoricoComandasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveHistoricoComandasRow(ByVal row As HistoricoComandasRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -12114,20 +8347,11 @@ Partial Public Class DsHistorico
         Inherits Global.System.Data.TypedTableBase(Of HistoricoLineasRow)
 
         Private columnNumComandaHistorico As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnNivel As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnPasado As Global.System.Data.DataColumn
-
         Private columnAnulado As Global.System.Data.DataColumn
-
-        Private columnMinutosDesdeAltaHastaPasado As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -12135,27 +8359,6 @@ Partial Public Class DsHistorico
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property NumComandaHistoricoColumn() As Global.System.Data.DataColumn
@@ -12188,21 +8391,9 @@ Partial Public Class DsHistorico
             End Get
         End Property
 
-        Public ReadOnly Property PasadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnPasado
-            End Get
-        End Property
-
         Public ReadOnly Property AnuladoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnAnulado
-            End Get
-        End Property
-
-        Public ReadOnly Property MinutosDesdeAltaHastaPasadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMinutosDesdeAltaHastaPasado
             End Get
         End Property
 
@@ -12219,14 +8410,6 @@ Partial Public Class DsHistorico
             End Get
         End Property
 
-        Public Event HistoricoLineasRowChanging As HistoricoLineasRowChangeEventHandler
-
-        Public Event HistoricoLineasRowChanged As HistoricoLineasRowChangeEventHandler
-
-        Public Event HistoricoLineasRowDeleting As HistoricoLineasRowChangeEventHandler
-
-        Public Event HistoricoLineasRowDeleted As HistoricoLineasRowChangeEventHandler
-
         Public Overloads Sub AddHistoricoLineasRow(ByVal row As HistoricoLineasRow)
             Me.Rows.Add(row)
         End Sub
@@ -12240,10 +8423,6 @@ Partial Public Class DsHistorico
             rowHistoricoLineasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowHistoricoLineasRow)
             Return rowHistoricoLineasRow
-        End Function
-
-        Public Function FindByNumComandaHistoricoLinea(ByVal NumComandaHistorico As Integer, ByVal Linea As Decimal) As HistoricoLineasRow
-            Return CType(Me.Rows.Find(New Object() {NumComandaHistorico, Linea}),HistoricoLineasRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -12262,9 +8441,7 @@ Partial Public Class DsHistorico
             Me.columnNivel = MyBase.Columns("Nivel")
             Me.columnUnidades = MyBase.Columns("Unidades")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnPasado = MyBase.Columns("Pasado")
             Me.columnAnulado = MyBase.Columns("Anulado")
-            Me.columnMinutosDesdeAltaHastaPasado = MyBase.Columns("MinutosDesdeAltaHastaPasado")
         End Sub
 
         Private Sub InitClass()
@@ -12278,26 +8455,20 @@ Partial Public Class DsHistorico
             MyBase.Columns.Add(Me.columnUnidades)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnPasado = New Global.System.Data.DataColumn("Pasado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnPasado)
+            MyBase.Columns.Add("Pasado", GetType(Boolean))
             Me.columnAnulado = New Global.System.Data.DataColumn("Anulado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnAnulado)
-            Me.columnMinutosDesdeAltaHastaPasado = New Global.System.Data.DataColumn("MinutosDesdeAltaHastaPasado", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMinutosDesdeAltaHastaPasado)
+            MyBase.Columns.Add("MinutosDesdeAltaHastaPasado", GetType(Short))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNumComandaHistorico, Me.columnLinea}, True))
             Me.columnNumComandaHistorico.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
             Me.columnNivel.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnPasado.AllowDBNull = False
+            MyBase.Columns("Pasado").AllowDBNull = False
             Me.columnAnulado.AllowDBNull = False
-            Me.columnMinutosDesdeAltaHastaPasado.AllowDBNull = False
+            MyBase.Columns("MinutosDesdeAltaHastaPasado").AllowDBNull = False
         End Sub
-
-        Public Function NewHistoricoLineasRow() As HistoricoLineasRow
-            Return CType(Me.NewRow,HistoricoLineasRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New HistoricoLineasRow(builder)
@@ -12307,30 +8478,6 @@ Partial Public Class DsHistorico
             Return GetType(HistoricoLineasRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent HistoricoLineasRowChanged(Me, New HistoricoLineasRowChangeEvent(CType(e.Row,HistoricoLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent HistoricoLineasRowChanging(Me, New HistoricoLineasRowChangeEvent(CType(e.Row,HistoricoLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent HistoricoLineasRowDeleted(Me, New HistoricoLineasRowChangeEvent(CType(e.Row,HistoricoLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent HistoricoLineasRowDeleting(Me, New HistoricoLineasRowChangeEvent(CType(e.Row,HistoricoLineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveHistoricoLineasRow(ByVal row As HistoricoLineasRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -12338,16 +8485,10 @@ Partial Public Class DsHistorico
         Inherits Global.System.Data.TypedTableBase(Of HistoricoSubLineasRow)
 
         Private columnNumComandaHistorico As Global.System.Data.DataColumn
-
         Private columnLinea As Global.System.Data.DataColumn
-
         Private columnSublinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnTipoSubLinea As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -12355,27 +8496,6 @@ Partial Public Class DsHistorico
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property NumComandaHistoricoColumn() As Global.System.Data.DataColumn
@@ -12408,12 +8528,6 @@ Partial Public Class DsHistorico
             End Get
         End Property
 
-        Public ReadOnly Property TipoSubLineaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnTipoSubLinea
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -12427,14 +8541,6 @@ Partial Public Class DsHistorico
             End Get
         End Property
 
-        Public Event HistoricoSubLineasRowChanging As HistoricoSubLineasRowChangeEventHandler
-
-        Public Event HistoricoSubLineasRowChanged As HistoricoSubLineasRowChangeEventHandler
-
-        Public Event HistoricoSubLineasRowDeleting As HistoricoSubLineasRowChangeEventHandler
-
-        Public Event HistoricoSubLineasRowDeleted As HistoricoSubLineasRowChangeEventHandler
-
         Public Overloads Sub AddHistoricoSubLineasRow(ByVal row As HistoricoSubLineasRow)
             Me.Rows.Add(row)
         End Sub
@@ -12445,10 +8551,6 @@ Partial Public Class DsHistorico
             rowHistoricoSubLineasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowHistoricoSubLineasRow)
             Return rowHistoricoSubLineasRow
-        End Function
-
-        Public Function FindByNumComandaHistoricoLineaSublinea(ByVal NumComandaHistorico As Integer, ByVal Linea As Decimal, ByVal Sublinea As Decimal) As HistoricoSubLineasRow
-            Return CType(Me.Rows.Find(New Object() {NumComandaHistorico, Linea, Sublinea}),HistoricoSubLineasRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -12467,7 +8569,6 @@ Partial Public Class DsHistorico
             Me.columnSublinea = MyBase.Columns("Sublinea")
             Me.columnUnidades = MyBase.Columns("Unidades")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnTipoSubLinea = MyBase.Columns("TipoSubLinea")
         End Sub
 
         Private Sub InitClass()
@@ -12481,20 +8582,15 @@ Partial Public Class DsHistorico
             MyBase.Columns.Add(Me.columnUnidades)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnTipoSubLinea = New Global.System.Data.DataColumn("TipoSubLinea", GetType(Byte), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnTipoSubLinea)
+            MyBase.Columns.Add("TipoSubLinea", GetType(Byte))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnNumComandaHistorico, Me.columnLinea, Me.columnSublinea}, True))
             Me.columnNumComandaHistorico.AllowDBNull = False
             Me.columnLinea.AllowDBNull = False
             Me.columnSublinea.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnTipoSubLinea.AllowDBNull = False
+            MyBase.Columns("TipoSubLinea").AllowDBNull = False
         End Sub
-
-        Public Function NewHistoricoSubLineasRow() As HistoricoSubLineasRow
-            Return CType(Me.NewRow,HistoricoSubLineasRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New HistoricoSubLineasRow(builder)
@@ -12503,30 +8599,6 @@ Partial Public Class DsHistorico
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(HistoricoSubLineasRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent HistoricoSubLineasRowChanged(Me, New HistoricoSubLineasRowChangeEvent(CType(e.Row,HistoricoSubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent HistoricoSubLineasRowChanging(Me, New HistoricoSubLineasRowChangeEvent(CType(e.Row,HistoricoSubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent HistoricoSubLineasRowDeleted(Me, New HistoricoSubLineasRowChangeEvent(CType(e.Row,HistoricoSubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent HistoricoSubLineasRowDeleting(Me, New HistoricoSubLineasRowChangeEvent(CType(e.Row,HistoricoSubLineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveHistoricoSubLineasRow(ByVal row As HistoricoSubLineasRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -12560,10 +8632,10 @@ Partial Public Class DsHistorico
 
         Public Property Num_Comanda() As Decimal
             Get
-                Return CType(Me(Me.tableHistoricoComandas.Num_ComandaColumn),Decimal)
+                Return CType(Me("Num_Comanda"),Decimal)
             End Get
             Set
-                Me(Me.tableHistoricoComandas.Num_ComandaColumn) = value
+                Me("Num_Comanda") = value
             End Set
         End Property
 
@@ -12578,28 +8650,28 @@ Partial Public Class DsHistorico
 
         Public Property NumeroReferencia() As Decimal
             Get
-                Return CType(Me(Me.tableHistoricoComandas.NumeroReferenciaColumn),Decimal)
+                Return CType(Me("NumeroReferencia"),Decimal)
             End Get
             Set
-                Me(Me.tableHistoricoComandas.NumeroReferenciaColumn) = value
+                Me("NumeroReferencia") = value
             End Set
         End Property
 
         Public Property NombreSalon() As String
             Get
-                Return CType(Me(Me.tableHistoricoComandas.NombreSalonColumn),String)
+                Return CType(Me("NombreSalon"),String)
             End Get
             Set
-                Me(Me.tableHistoricoComandas.NombreSalonColumn) = value
+                Me("NombreSalon") = value
             End Set
         End Property
 
         Public Property NombreEmpleadoApertura() As String
             Get
-                Return CType(Me(Me.tableHistoricoComandas.NombreEmpleadoAperturaColumn),String)
+                Return CType(Me("NombreEmpleadoApertura"),String)
             End Get
             Set
-                Me(Me.tableHistoricoComandas.NombreEmpleadoAperturaColumn) = value
+                Me("NombreEmpleadoApertura") = value
             End Set
         End Property
 
@@ -12614,19 +8686,19 @@ Partial Public Class DsHistorico
 
         Public Property FechaYHoraPrimeraLinea() As Date
             Get
-                Return CType(Me(Me.tableHistoricoComandas.FechaYHoraPrimeraLineaColumn),Date)
+                Return CType(Me("FechaYHoraPrimeraLinea"),Date)
             End Get
             Set
-                Me(Me.tableHistoricoComandas.FechaYHoraPrimeraLineaColumn) = value
+                Me("FechaYHoraPrimeraLinea") = value
             End Set
         End Property
 
         Public Property FechaYHoraSalida() As Date
             Get
-                Return CType(Me(Me.tableHistoricoComandas.FechaYHoraSalidaColumn),Date)
+                Return CType(Me("FechaYHoraSalida"),Date)
             End Get
             Set
-                Me(Me.tableHistoricoComandas.FechaYHoraSalidaColumn) = value
+                Me("FechaYHoraSalida") = value
             End Set
         End Property
 
@@ -12639,40 +8711,6 @@ Partial Public Class DsHistorico
             End Set
         End Property
 
-        Public Function GetHistoricoLineasRows() As HistoricoLineasRow()
-            If (Me.Table.ChildRelations("HistoricoComandas_HistoricoLineas") Is Nothing) Then
-                Return New HistoricoLineasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("HistoricoComandas_HistoricoLineas")),HistoricoLineasRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class HistoricoComandasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As HistoricoComandasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As HistoricoComandasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As HistoricoComandasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class HistoricoLineasRow
@@ -12732,10 +8770,10 @@ Partial Public Class DsHistorico
 
         Public Property Pasado() As Boolean
             Get
-                Return CType(Me(Me.tableHistoricoLineas.PasadoColumn),Boolean)
+                Return CType(Me("Pasado"),Boolean)
             End Get
             Set
-                Me(Me.tableHistoricoLineas.PasadoColumn) = value
+                Me("Pasado") = value
             End Set
         End Property
 
@@ -12750,10 +8788,10 @@ Partial Public Class DsHistorico
 
         Public Property MinutosDesdeAltaHastaPasado() As Short
             Get
-                Return CType(Me(Me.tableHistoricoLineas.MinutosDesdeAltaHastaPasadoColumn),Short)
+                Return CType(Me("MinutosDesdeAltaHastaPasado"),Short)
             End Get
             Set
-                Me(Me.tableHistoricoLineas.MinutosDesdeAltaHastaPasadoColumn) = value
+                Me("MinutosDesdeAltaHastaPasado") = value
             End Set
         End Property
 
@@ -12766,32 +8804,6 @@ Partial Public Class DsHistorico
             End Set
         End Property
 
-    End Class
-
-    Public Class HistoricoLineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As HistoricoLineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As HistoricoLineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As HistoricoLineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class HistoricoSubLineasRow
@@ -12851,39 +8863,13 @@ Partial Public Class DsHistorico
 
         Public Property TipoSubLinea() As Byte
             Get
-                Return CType(Me(Me.tableHistoricoSubLineas.TipoSubLineaColumn),Byte)
+                Return CType(Me("TipoSubLinea"),Byte)
             End Get
             Set
-                Me(Me.tableHistoricoSubLineas.TipoSubLineaColumn) = value
+                Me("TipoSubLinea") = value
             End Set
         End Property
 
-    End Class
-
-    Public Class HistoricoSubLineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As HistoricoSubLineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As HistoricoSubLineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As HistoricoSubLineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class
@@ -13018,64 +9004,17 @@ Partial Public Class DsEmisionCocina
         End If
     End Sub
 
-    Private Function ShouldSerializeCabecera() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeNiveles() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeLineas() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeSubLineas() As Boolean
-        Return False
-    End Function
-
-    Private Function ShouldSerializeSubSubLineas() As Boolean
-        Return False
-    End Function
-
-    Public Delegate Sub CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As CabeceraRowChangeEvent)
-
-    Public Delegate Sub NivelesRowChangeEventHandler(ByVal sender As Object, ByVal e As NivelesRowChangeEvent)
-
-    Public Delegate Sub LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As LineasRowChangeEvent)
-
-    Public Delegate Sub SubLineasRowChangeEventHandler(ByVal sender As Object, ByVal e As SubLineasRowChangeEvent)
-
-    Public Delegate Sub SubSubLineasRowChangeEventHandler(ByVal sender As Object, ByVal e As SubSubLineasRowChangeEvent)
-
     <Global.System.Serializable()>  _
     Partial Public Class CabeceraDataTable
         Inherits Global.System.Data.TypedTableBase(Of CabeceraRow)
 
         Private columnIdEmisor As Global.System.Data.DataColumn
-
         Private columnNum_Comanda As Global.System.Data.DataColumn
-
         Private columnTerminal As Global.System.Data.DataColumn
-
         Private columnSalon_Barra As Global.System.Data.DataColumn
-
-        Private columnNumeroReferencia As Global.System.Data.DataColumn
-
-        Private columnNombreSalon As Global.System.Data.DataColumn
-
-        Private columnNombreEmpleadoApertura As Global.System.Data.DataColumn
-
         Private columnComensales As Global.System.Data.DataColumn
-
         Private columnTipo_Comanda As Global.System.Data.DataColumn
-
-        Private columnHoraAlta As Global.System.Data.DataColumn
-
         Private columnSuTurno As Global.System.Data.DataColumn
-
-        Private columnHoraModificacion As Global.System.Data.DataColumn
-
         Private columnFechaEmision As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -13084,27 +9023,6 @@ Partial Public Class DsEmisionCocina
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdEmisorColumn() As Global.System.Data.DataColumn
@@ -13131,24 +9049,6 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
-        Public ReadOnly Property NumeroReferenciaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNumeroReferencia
-            End Get
-        End Property
-
-        Public ReadOnly Property NombreSalonColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNombreSalon
-            End Get
-        End Property
-
-        Public ReadOnly Property NombreEmpleadoAperturaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNombreEmpleadoApertura
-            End Get
-        End Property
-
         Public ReadOnly Property ComensalesColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnComensales
@@ -13161,21 +9061,9 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
-        Public ReadOnly Property HoraAltaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHoraAlta
-            End Get
-        End Property
-
         Public ReadOnly Property SuTurnoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnSuTurno
-            End Get
-        End Property
-
-        Public ReadOnly Property HoraModificacionColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHoraModificacion
             End Get
         End Property
 
@@ -13198,14 +9086,6 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
-        Public Event CabeceraRowChanging As CabeceraRowChangeEventHandler
-
-        Public Event CabeceraRowChanged As CabeceraRowChangeEventHandler
-
-        Public Event CabeceraRowDeleting As CabeceraRowChangeEventHandler
-
-        Public Event CabeceraRowDeleted As CabeceraRowChangeEventHandler
-
         Public Overloads Sub AddCabeceraRow(ByVal row As CabeceraRow)
             Me.Rows.Add(row)
         End Sub
@@ -13216,10 +9096,6 @@ Partial Public Class DsEmisionCocina
             rowCabeceraRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowCabeceraRow)
             Return rowCabeceraRow
-        End Function
-
-        Public Function FindByIdEmisorNum_ComandaTerminal(ByVal IdEmisor As String, ByVal Num_Comanda As Decimal, ByVal Terminal As Decimal) As CabeceraRow
-            Return CType(Me.Rows.Find(New Object() {IdEmisor, Num_Comanda, Terminal}),CabeceraRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -13237,14 +9113,9 @@ Partial Public Class DsEmisionCocina
             Me.columnNum_Comanda = MyBase.Columns("Num_Comanda")
             Me.columnTerminal = MyBase.Columns("Terminal")
             Me.columnSalon_Barra = MyBase.Columns("Salon_Barra")
-            Me.columnNumeroReferencia = MyBase.Columns("NumeroReferencia")
-            Me.columnNombreSalon = MyBase.Columns("NombreSalon")
-            Me.columnNombreEmpleadoApertura = MyBase.Columns("NombreEmpleadoApertura")
             Me.columnComensales = MyBase.Columns("Comensales")
             Me.columnTipo_Comanda = MyBase.Columns("Tipo_Comanda")
-            Me.columnHoraAlta = MyBase.Columns("HoraAlta")
             Me.columnSuTurno = MyBase.Columns("SuTurno")
-            Me.columnHoraModificacion = MyBase.Columns("HoraModificacion")
             Me.columnFechaEmision = MyBase.Columns("FechaEmision")
         End Sub
 
@@ -13257,22 +9128,17 @@ Partial Public Class DsEmisionCocina
             MyBase.Columns.Add(Me.columnTerminal)
             Me.columnSalon_Barra = New Global.System.Data.DataColumn("Salon_Barra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSalon_Barra)
-            Me.columnNumeroReferencia = New Global.System.Data.DataColumn("NumeroReferencia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNumeroReferencia)
-            Me.columnNombreSalon = New Global.System.Data.DataColumn("NombreSalon", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNombreSalon)
-            Me.columnNombreEmpleadoApertura = New Global.System.Data.DataColumn("NombreEmpleadoApertura", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnNombreEmpleadoApertura)
+            MyBase.Columns.Add("NumeroReferencia", GetType(Decimal))
+            MyBase.Columns.Add("NombreSalon", GetType(String))
+            MyBase.Columns.Add("NombreEmpleadoApertura", GetType(String))
             Me.columnComensales = New Global.System.Data.DataColumn("Comensales", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnComensales)
             Me.columnTipo_Comanda = New Global.System.Data.DataColumn("Tipo_Comanda", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Comanda)
-            Me.columnHoraAlta = New Global.System.Data.DataColumn("HoraAlta", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHoraAlta)
+            MyBase.Columns.Add("HoraAlta", GetType(Date))
             Me.columnSuTurno = New Global.System.Data.DataColumn("SuTurno", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnSuTurno)
-            Me.columnHoraModificacion = New Global.System.Data.DataColumn("HoraModificacion", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHoraModificacion)
+            MyBase.Columns.Add("HoraModificacion", GetType(Date))
             Me.columnFechaEmision = New Global.System.Data.DataColumn("FechaEmision", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFechaEmision)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdEmisor, Me.columnNum_Comanda, Me.columnTerminal}, True))
@@ -13280,14 +9146,14 @@ Partial Public Class DsEmisionCocina
             Me.columnNum_Comanda.AllowDBNull = False
             Me.columnTerminal.AllowDBNull = False
             Me.columnSalon_Barra.AllowDBNull = False
-            Me.columnNumeroReferencia.AllowDBNull = False
-            Me.columnNombreSalon.AllowDBNull = False
-            Me.columnNombreEmpleadoApertura.AllowDBNull = False
+            MyBase.Columns("NumeroReferencia").AllowDBNull = False
+            MyBase.Columns("NombreSalon").AllowDBNull = False
+            MyBase.Columns("NombreEmpleadoApertura").AllowDBNull = False
             Me.columnComensales.AllowDBNull = False
             Me.columnTipo_Comanda.AllowDBNull = False
-            Me.columnHoraAlta.AllowDBNull = False
+            MyBase.Columns("HoraAlta").AllowDBNull = False
             Me.columnSuTurno.AllowDBNull = False
-            Me.columnHoraModificacion.AllowDBNull = False
+            MyBase.Columns("HoraModificacion").AllowDBNull = False
             Me.columnFechaEmision.AllowDBNull = False
         End Sub
 
@@ -13303,30 +9169,6 @@ Partial Public Class DsEmisionCocina
             Return GetType(CabeceraRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent CabeceraRowChanged(Me, New CabeceraRowChangeEvent(CType(e.Row,CabeceraRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent CabeceraRowChanging(Me, New CabeceraRowChangeEvent(CType(e.Row,CabeceraRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent CabeceraRowDeleted(Me, New CabeceraRowChangeEvent(CType(e.Row,CabeceraRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent CabeceraRowDeleting(Me, New CabeceraRowChangeEvent(CType(e.Row,CabeceraRow), e.Action))
-        End Sub
-
-        Public Sub RemoveCabeceraRow(ByVal row As CabeceraRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -13334,14 +9176,9 @@ Partial Public Class DsEmisionCocina
         Inherits Global.System.Data.TypedTableBase(Of NivelesRow)
 
         Private columnIdEmisor As Global.System.Data.DataColumn
-
         Private columnNumComanda As Global.System.Data.DataColumn
-
         Private columnNivel As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnXXX As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -13349,27 +9186,6 @@ Partial Public Class DsEmisionCocina
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdEmisorColumn() As Global.System.Data.DataColumn
@@ -13396,12 +9212,6 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
-        Public ReadOnly Property XXXColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnXXX
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -13414,14 +9224,6 @@ Partial Public Class DsEmisionCocina
                 Return CType(Me.Rows(index),NivelesRow)
             End Get
         End Property
-
-        Public Event NivelesRowChanging As NivelesRowChangeEventHandler
-
-        Public Event NivelesRowChanged As NivelesRowChangeEventHandler
-
-        Public Event NivelesRowDeleting As NivelesRowChangeEventHandler
-
-        Public Event NivelesRowDeleted As NivelesRowChangeEventHandler
 
         Public Overloads Sub AddNivelesRow(ByVal row As NivelesRow)
             Me.Rows.Add(row)
@@ -13454,7 +9256,6 @@ Partial Public Class DsEmisionCocina
             Me.columnNumComanda = MyBase.Columns("NumComanda")
             Me.columnNivel = MyBase.Columns("Nivel")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnXXX = MyBase.Columns("XXX")
         End Sub
 
         Private Sub InitClass()
@@ -13466,19 +9267,14 @@ Partial Public Class DsEmisionCocina
             MyBase.Columns.Add(Me.columnNivel)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnXXX = New Global.System.Data.DataColumn("XXX", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnXXX)
+            MyBase.Columns.Add("XXX", GetType(Integer))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdEmisor, Me.columnNumComanda, Me.columnNivel}, True))
             Me.columnIdEmisor.AllowDBNull = False
             Me.columnNumComanda.AllowDBNull = False
             Me.columnNivel.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnXXX.AllowDBNull = False
+            MyBase.Columns("XXX").AllowDBNull = False
         End Sub
-
-        Public Function NewNivelesRow() As NivelesRow
-            Return CType(Me.NewRow,NivelesRow)
-        End Function
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New NivelesRow(builder)
@@ -13488,30 +9284,6 @@ Partial Public Class DsEmisionCocina
             Return GetType(NivelesRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent NivelesRowChanged(Me, New NivelesRowChangeEvent(CType(e.Row,NivelesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent NivelesRowChanging(Me, New NivelesRowChangeEvent(CType(e.Row,NivelesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent NivelesRowDeleted(Me, New NivelesRowChangeEvent(CType(e.Row,NivelesRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent NivelesRowDeleting(Me, New NivelesRowChangeEvent(CType(e.Row,NivelesRow), e.Action))
-        End Sub
-
-        Public Sub RemoveNivelesRow(ByVal row As NivelesRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -13519,20 +9291,10 @@ Partial Public Class DsEmisionCocina
         Inherits Global.System.Data.TypedTableBase(Of LineasRow)
 
         Private columnIdEmisor As Global.System.Data.DataColumn
-
         Private columnIdLinea As Global.System.Data.DataColumn
-
         Private columnNivel As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
-
-        Private columnHoraAlta As Global.System.Data.DataColumn
-
-        Private columnMinutosDesdeAltaHastaPasado As Global.System.Data.DataColumn
-
-        Private columnEstadoLinea As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -13540,27 +9302,6 @@ Partial Public Class DsEmisionCocina
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdEmisorColumn() As Global.System.Data.DataColumn
@@ -13593,24 +9334,6 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
-        Public ReadOnly Property HoraAltaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnHoraAlta
-            End Get
-        End Property
-
-        Public ReadOnly Property MinutosDesdeAltaHastaPasadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnMinutosDesdeAltaHastaPasado
-            End Get
-        End Property
-
-        Public ReadOnly Property EstadoLineaColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnEstadoLinea
-            End Get
-        End Property
-
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -13624,14 +9347,6 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
-        Public Event LineasRowChanging As LineasRowChangeEventHandler
-
-        Public Event LineasRowChanged As LineasRowChangeEventHandler
-
-        Public Event LineasRowDeleting As LineasRowChangeEventHandler
-
-        Public Event LineasRowDeleted As LineasRowChangeEventHandler
-
         Public Overloads Sub AddLineasRow(ByVal row As LineasRow)
             Me.Rows.Add(row)
         End Sub
@@ -13642,10 +9357,6 @@ Partial Public Class DsEmisionCocina
             rowLineasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowLineasRow)
             Return rowLineasRow
-        End Function
-
-        Public Function FindByIdEmisorIdLinea(ByVal IdEmisor As String, ByVal IdLinea As Integer) As LineasRow
-            Return CType(Me.Rows.Find(New Object() {IdEmisor, IdLinea}),LineasRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -13664,9 +9375,6 @@ Partial Public Class DsEmisionCocina
             Me.columnNivel = MyBase.Columns("Nivel")
             Me.columnUnidades = MyBase.Columns("Unidades")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnHoraAlta = MyBase.Columns("HoraAlta")
-            Me.columnMinutosDesdeAltaHastaPasado = MyBase.Columns("MinutosDesdeAltaHastaPasado")
-            Me.columnEstadoLinea = MyBase.Columns("EstadoLinea")
         End Sub
 
         Private Sub InitClass()
@@ -13680,21 +9388,18 @@ Partial Public Class DsEmisionCocina
             MyBase.Columns.Add(Me.columnUnidades)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnHoraAlta = New Global.System.Data.DataColumn("HoraAlta", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnHoraAlta)
-            Me.columnMinutosDesdeAltaHastaPasado = New Global.System.Data.DataColumn("MinutosDesdeAltaHastaPasado", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnMinutosDesdeAltaHastaPasado)
-            Me.columnEstadoLinea = New Global.System.Data.DataColumn("EstadoLinea", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnEstadoLinea)
+            MyBase.Columns.Add("HoraAlta", GetType(Date))
+            MyBase.Columns.Add("MinutosDesdeAltaHastaPasado", GetType(Short))
+            MyBase.Columns.Add("EstadoLinea", GetType(Integer))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdEmisor, Me.columnIdLinea}, True))
             Me.columnIdEmisor.AllowDBNull = False
             Me.columnIdLinea.AllowDBNull = False
             Me.columnNivel.AllowDBNull = False
             Me.columnUnidades.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            Me.columnHoraAlta.AllowDBNull = False
-            Me.columnMinutosDesdeAltaHastaPasado.AllowDBNull = False
-            Me.columnEstadoLinea.AllowDBNull = False
+            MyBase.Columns("HoraAlta").AllowDBNull = False
+            MyBase.Columns("MinutosDesdeAltaHastaPasado").AllowDBNull = False
+            MyBase.Columns("EstadoLinea").AllowDBNull = False
         End Sub
 
         Public Function NewLineasRow() As LineasRow
@@ -13709,30 +9414,6 @@ Partial Public Class DsEmisionCocina
             Return GetType(LineasRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent LineasRowChanged(Me, New LineasRowChangeEvent(CType(e.Row,LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent LineasRowChanging(Me, New LineasRowChangeEvent(CType(e.Row,LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent LineasRowDeleted(Me, New LineasRowChangeEvent(CType(e.Row,LineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent LineasRowDeleting(Me, New LineasRowChangeEvent(CType(e.Row,LineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveLineasRow(ByVal row As LineasRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -13740,13 +9421,9 @@ Partial Public Class DsEmisionCocina
         Inherits Global.System.Data.TypedTableBase(Of SubLineasRow)
 
         Private columnIdEmisor As Global.System.Data.DataColumn
-
         Private columnIdLinea As Global.System.Data.DataColumn
-
         Private columnSubLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -13755,27 +9432,6 @@ Partial Public Class DsEmisionCocina
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdEmisorColumn() As Global.System.Data.DataColumn
@@ -13821,14 +9477,6 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
-        Public Event SubLineasRowChanging As SubLineasRowChangeEventHandler
-
-        Public Event SubLineasRowChanged As SubLineasRowChangeEventHandler
-
-        Public Event SubLineasRowDeleting As SubLineasRowChangeEventHandler
-
-        Public Event SubLineasRowDeleted As SubLineasRowChangeEventHandler
-
         Public Overloads Sub AddSubLineasRow(ByVal row As SubLineasRow)
             Me.Rows.Add(row)
         End Sub
@@ -13845,10 +9493,6 @@ Partial Public Class DsEmisionCocina
             rowSubLineasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowSubLineasRow)
             Return rowSubLineasRow
-        End Function
-
-        Public Function FindByIdEmisorSubLinea(ByVal IdEmisor As String, ByVal SubLinea As Integer) As SubLineasRow
-            Return CType(Me.Rows.Find(New Object() {IdEmisor, SubLinea}),SubLineasRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -13891,10 +9535,6 @@ Partial Public Class DsEmisionCocina
             Me.columnDescripcion.AllowDBNull = False
         End Sub
 
-        Public Function NewSubLineasRow() As SubLineasRow
-            Return CType(Me.NewRow,SubLineasRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SubLineasRow(builder)
         End Function
@@ -13903,30 +9543,6 @@ Partial Public Class DsEmisionCocina
             Return GetType(SubLineasRow)
         End Function
 
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent SubLineasRowChanged(Me, New SubLineasRowChangeEvent(CType(e.Row,SubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent SubLineasRowChanging(Me, New SubLineasRowChangeEvent(CType(e.Row,SubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent SubLineasRowDeleted(Me, New SubLineasRowChangeEvent(CType(e.Row,SubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent SubLineasRowDeleting(Me, New SubLineasRowChangeEvent(CType(e.Row,SubLineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveSubLineasRow(ByVal row As SubLineasRow)
-            Me.Rows.Remove(row)
-        End Sub
-
     End Class
 
     <Global.System.Serializable()>  _
@@ -13934,13 +9550,9 @@ Partial Public Class DsEmisionCocina
         Inherits Global.System.Data.TypedTableBase(Of SubSubLineasRow)
 
         Private columnIdEmisor As Global.System.Data.DataColumn
-
         Private columnSubLinea As Global.System.Data.DataColumn
-
         Private columnSubSubLinea As Global.System.Data.DataColumn
-
         Private columnUnidades As Global.System.Data.DataColumn
-
         Private columnDescripcion As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -13949,27 +9561,6 @@ Partial Public Class DsEmisionCocina
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property IdEmisorColumn() As Global.System.Data.DataColumn
@@ -14015,14 +9606,6 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
-        Public Event SubSubLineasRowChanging As SubSubLineasRowChangeEventHandler
-
-        Public Event SubSubLineasRowChanged As SubSubLineasRowChangeEventHandler
-
-        Public Event SubSubLineasRowDeleting As SubSubLineasRowChangeEventHandler
-
-        Public Event SubSubLineasRowDeleted As SubSubLineasRowChangeEventHandler
-
         Public Overloads Sub AddSubSubLineasRow(ByVal row As SubSubLineasRow)
             Me.Rows.Add(row)
         End Sub
@@ -14039,10 +9622,6 @@ Partial Public Class DsEmisionCocina
             rowSubSubLineasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowSubSubLineasRow)
             Return rowSubSubLineasRow
-        End Function
-
-        Public Function FindByIdEmisorSubSubLinea(ByVal IdEmisor As String, ByVal SubSubLinea As Integer) As SubSubLineasRow
-            Return CType(Me.Rows.Find(New Object() {IdEmisor, SubSubLinea}),SubSubLineasRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -14085,10 +9664,6 @@ Partial Public Class DsEmisionCocina
             Me.columnDescripcion.AllowDBNull = False
         End Sub
 
-        Public Function NewSubSubLineasRow() As SubSubLineasRow
-            Return CType(Me.NewRow,SubSubLineasRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New SubSubLineasRow(builder)
         End Function
@@ -14096,30 +9671,6 @@ Partial Public Class DsEmisionCocina
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(SubSubLineasRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent SubSubLineasRowChanged(Me, New SubSubLineasRowChangeEvent(CType(e.Row,SubSubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent SubSubLineasRowChanging(Me, New SubSubLineasRowChangeEvent(CType(e.Row,SubSubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent SubSubLineasRowDeleted(Me, New SubSubLineasRowChangeEvent(CType(e.Row,SubSubLineasRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent SubSubLineasRowDeleting(Me, New SubSubLineasRowChangeEvent(CType(e.Row,SubSubLineasRow), e.Action))
-        End Sub
-
-        Public Sub RemoveSubSubLineasRow(ByVal row As SubSubLineasRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -14171,28 +9722,28 @@ Partial Public Class DsEmisionCocina
 
         Public Property NumeroReferencia() As Decimal
             Get
-                Return CType(Me(Me.tableCabecera.NumeroReferenciaColumn),Decimal)
+                Return CType(Me("NumeroReferencia"),Decimal)
             End Get
             Set
-                Me(Me.tableCabecera.NumeroReferenciaColumn) = value
+                Me("NumeroReferencia") = value
             End Set
         End Property
 
         Public Property NombreSalon() As String
             Get
-                Return CType(Me(Me.tableCabecera.NombreSalonColumn),String)
+                Return CType(Me("NombreSalon"),String)
             End Get
             Set
-                Me(Me.tableCabecera.NombreSalonColumn) = value
+                Me("NombreSalon") = value
             End Set
         End Property
 
         Public Property NombreEmpleadoApertura() As String
             Get
-                Return CType(Me(Me.tableCabecera.NombreEmpleadoAperturaColumn),String)
+                Return CType(Me("NombreEmpleadoApertura"),String)
             End Get
             Set
-                Me(Me.tableCabecera.NombreEmpleadoAperturaColumn) = value
+                Me("NombreEmpleadoApertura") = value
             End Set
         End Property
 
@@ -14216,10 +9767,10 @@ Partial Public Class DsEmisionCocina
 
         Public Property HoraAlta() As Date
             Get
-                Return CType(Me(Me.tableCabecera.HoraAltaColumn),Date)
+                Return CType(Me("HoraAlta"),Date)
             End Get
             Set
-                Me(Me.tableCabecera.HoraAltaColumn) = value
+                Me("HoraAlta") = value
             End Set
         End Property
 
@@ -14234,10 +9785,10 @@ Partial Public Class DsEmisionCocina
 
         Public Property HoraModificacion() As Date
             Get
-                Return CType(Me(Me.tableCabecera.HoraModificacionColumn),Date)
+                Return CType(Me("HoraModificacion"),Date)
             End Get
             Set
-                Me(Me.tableCabecera.HoraModificacionColumn) = value
+                Me("HoraModificacion") = value
             End Set
         End Property
 
@@ -14250,32 +9801,6 @@ Partial Public Class DsEmisionCocina
             End Set
         End Property
 
-    End Class
-
-    Public Class CabeceraRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As CabeceraRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As CabeceraRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class NivelesRow
@@ -14326,39 +9851,13 @@ Partial Public Class DsEmisionCocina
 
         Public Property XXX() As Integer
             Get
-                Return CType(Me(Me.tableNiveles.XXXColumn),Integer)
+                Return CType(Me("XXX"),Integer)
             End Get
             Set
-                Me(Me.tableNiveles.XXXColumn) = value
+                Me("XXX") = value
             End Set
         End Property
 
-    End Class
-
-    Public Class NivelesRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As NivelesRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As NivelesRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As NivelesRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class LineasRow
@@ -14418,65 +9917,31 @@ Partial Public Class DsEmisionCocina
 
         Public Property HoraAlta() As Date
             Get
-                Return CType(Me(Me.tableLineas.HoraAltaColumn),Date)
+                Return CType(Me("HoraAlta"),Date)
             End Get
             Set
-                Me(Me.tableLineas.HoraAltaColumn) = value
+                Me("HoraAlta") = value
             End Set
         End Property
 
         Public Property MinutosDesdeAltaHastaPasado() As Short
             Get
-                Return CType(Me(Me.tableLineas.MinutosDesdeAltaHastaPasadoColumn),Short)
+                Return CType(Me("MinutosDesdeAltaHastaPasado"),Short)
             End Get
             Set
-                Me(Me.tableLineas.MinutosDesdeAltaHastaPasadoColumn) = value
+                Me("MinutosDesdeAltaHastaPasado") = value
             End Set
         End Property
 
         Public Property EstadoLinea() As Integer
             Get
-                Return CType(Me(Me.tableLineas.EstadoLineaColumn),Integer)
+                Return CType(Me("EstadoLinea"),Integer)
             End Get
             Set
-                Me(Me.tableLineas.EstadoLineaColumn) = value
+                Me("EstadoLinea") = value
             End Set
         End Property
 
-        Public Function GetSubLineasRows() As SubLineasRow()
-            If (Me.Table.ChildRelations("Lineas_SubLineas") Is Nothing) Then
-                Return New SubLineasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("Lineas_SubLineas")),SubLineasRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class LineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As LineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As LineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As LineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class SubLineasRow
@@ -14543,40 +10008,6 @@ Partial Public Class DsEmisionCocina
             End Set
         End Property
 
-        Public Function GetSubSubLineasRows() As SubSubLineasRow()
-            If (Me.Table.ChildRelations("SubLineas_SubSubLineas") Is Nothing) Then
-                Return New SubSubLineasRow(-1) {}
-            Else
-                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("SubLineas_SubSubLineas")),SubSubLineasRow())
-            End If
-        End Function
-
-    End Class
-
-    Public Class SubLineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As SubLineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As SubLineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As SubLineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
     Partial Public Class SubSubLineasRow
@@ -14643,32 +10074,6 @@ Partial Public Class DsEmisionCocina
             End Set
         End Property
 
-    End Class
-
-    Public Class SubSubLineasRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As SubSubLineasRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As SubSubLineasRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As SubSubLineasRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class
@@ -14739,12 +10144,6 @@ Partial Public Class DSRecursosRed
         End If
     End Sub
 
-    Private Function ShouldSerializeRecursosRed() As Boolean
-        Return False
-    End Function
-
-    Public Delegate Sub RecursosRedRowChangeEventHandler(ByVal sender As Object, ByVal e As RecursosRedRowChangeEvent)
-
     <Global.System.Serializable()>  _
     Partial Public Class RecursosRedDataTable
         Inherits Global.System.Data.TypedTableBase(Of RecursosRedRow)
@@ -14757,27 +10156,6 @@ Partial Public Class DSRecursosRed
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
-        End Sub
-
-        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
-            MyBase.New(info, context)
-            Me.InitVars
         End Sub
 
         Public ReadOnly Property RecursoColumn() As Global.System.Data.DataColumn
@@ -14799,14 +10177,6 @@ Partial Public Class DSRecursosRed
             End Get
         End Property
 
-        Public Event RecursosRedRowChanging As RecursosRedRowChangeEventHandler
-
-        Public Event RecursosRedRowChanged As RecursosRedRowChangeEventHandler
-
-        Public Event RecursosRedRowDeleting As RecursosRedRowChangeEventHandler
-
-        Public Event RecursosRedRowDeleted As RecursosRedRowChangeEventHandler
-
         Public Overloads Sub AddRecursosRedRow(ByVal row As RecursosRedRow)
             Me.Rows.Add(row)
         End Sub
@@ -14817,10 +10187,6 @@ Partial Public Class DSRecursosRed
             rowRecursosRedRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowRecursosRedRow)
             Return rowRecursosRedRow
-        End Function
-
-        Public Function FindByRecurso(ByVal Recurso As String) As RecursosRedRow
-            Return CType(Me.Rows.Find(New Object() {Recurso}),RecursosRedRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -14844,10 +10210,6 @@ Partial Public Class DSRecursosRed
             Me.columnRecurso.AllowDBNull = False
         End Sub
 
-        Public Function NewRecursosRedRow() As RecursosRedRow
-            Return CType(Me.NewRow,RecursosRedRow)
-        End Function
-
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
             Return New RecursosRedRow(builder)
         End Function
@@ -14855,30 +10217,6 @@ Partial Public Class DSRecursosRed
         Protected Overrides Function GetRowType() As Global.System.Type
             Return GetType(RecursosRedRow)
         End Function
-
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent RecursosRedRowChanged(Me, New RecursosRedRowChangeEvent(CType(e.Row,RecursosRedRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent RecursosRedRowChanging(Me, New RecursosRedRowChangeEvent(CType(e.Row,RecursosRedRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent RecursosRedRowDeleted(Me, New RecursosRedRowChangeEvent(CType(e.Row,RecursosRedRow), e.Action))
-        End Sub
-
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent RecursosRedRowDeleting(Me, New RecursosRedRowChangeEvent(CType(e.Row,RecursosRedRow), e.Action))
-        End Sub
-
-        Public Sub RemoveRecursosRedRow(ByVal row As RecursosRedRow)
-            Me.Rows.Remove(row)
-        End Sub
 
     End Class
 
@@ -14901,32 +10239,6 @@ Partial Public Class DSRecursosRed
             End Set
         End Property
 
-    End Class
-
-    Public Class RecursosRedRowChangeEvent
-        Inherits Global.System.EventArgs
-
-        Private eventRow As RecursosRedRow
-
-        Private eventAction As Global.System.Data.DataRowAction
-
-        Public Sub New(ByVal row As RecursosRedRow, ByVal action As Global.System.Data.DataRowAction)
-            MyBase.New
-            Me.eventRow = row
-            Me.eventAction = action
-        End Sub
-
-        Public ReadOnly Property Row() As RecursosRedRow
-            Get
-                Return Me.eventRow
-            End Get
-        End Property
-
-        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
-            Get
-                Return Me.eventAction
-            End Get
-        End Property
     End Class
 
 End Class
