@@ -312,9 +312,8 @@ Public Class zMsgBox
         b.Text = Texto
         b.Tag = R
         b.Icono = icono
-        ' The shortcut key is the first letter of the caption, so Texto must not be empty or
-        ' Substring throws.
-        FocoBotonera.AddBoton(b, Texto.Substring(0, 1).ToUpper)
+        ' The shortcut key is the first letter of the caption (none for an empty caption).
+        FocoBotonera.AddBoton(b, Microsoft.VisualBasic.Left(Texto, 1).ToUpper)
     End Sub
 
     Private Sub Boton_Click(sender As Object, e As EventArgs) Handles Boton1.Click, Boton2.Click, Boton3.Click
