@@ -6185,9 +6185,9 @@ Partial Public Class DsConfigCocina
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddConfiguracionMonitorRow(ByVal Codigo As Integer, ByVal ComportamientoCambios As Byte, ByVal BorrarMesasFacturadas As Boolean, ByVal OrdenacionComandas As Byte, ByVal RutaSonidoNuevaComanda As String, ByVal RutaSonidoModificacionComanda As String, ByVal MostrarResumen As Boolean, ByVal ExpandirResumen As Boolean, ByVal RutaSonidoAviso As String, ByVal ColorPorNivel As Boolean, ByVal ColorPorNivelEnSublineas As Boolean, ByVal MostrarCabeceraDeNivel As Boolean, ByVal MostrarEmpleadoApertura As Boolean, ByVal TipoNumeracionesVisibles As Integer, ByVal AvisosTPVTipo As Integer, ByVal EstadoLineaCantada As Boolean, ByVal MostrarNoCantadasEnResumen As Boolean, ByVal NumFilasEnPantalla As Integer, ByVal NumColumnasEnPantalla As Integer, ByVal AvisosTPVEmpleado As Integer, ByVal AlReestablecerLinea As Integer, ByVal NombreParaTPV As String, ByVal AutoscrollComandaRemota As Boolean, ByVal ComandaRedondeada As Boolean, ByVal LineasVaciasEnResumen As Boolean, ByVal AutoscrollTipo As Integer, ByVal TipoLineaComandaVisual As Integer, ByVal NivelesMostrados As Integer, ByVal ColorFondoComanda As Integer, ByVal ColorFondoResumen As Integer, ByVal ComandasBarra_MonitorEntregas As Boolean, ByVal ComandasMesas_MonitorEntregas As Boolean, ByVal ComandasSDO_MonitorEntregas As Boolean, ByVal ComportamientoAlServirUltimaLinea As Integer, ByVal IdPantalla As Integer, ByVal XXX As Integer) As ConfiguracionMonitorRow
+        Public Overloads Function AddConfiguracionMonitorRow(ByVal Codigo As Integer, ByVal ComportamientoCambios As Byte, ByVal BorrarMesasFacturadas As Boolean, ByVal OrdenacionComandas As Byte, ByVal RutaSonidoNuevaComanda As String, ByVal RutaSonidoModificacionComanda As String, ByVal MostrarResumen As Boolean, ByVal ExpandirResumen As Boolean, ByVal RutaSonidoAviso As String, ByVal ColorPorNivel As Boolean, ByVal ColorPorNivelEnSublineas As Boolean, ByVal MostrarCabeceraDeNivel As Boolean, ByVal MostrarEmpleadoApertura As Boolean, ByVal TipoNumeracionesVisibles As Integer, ByVal AvisosTPVTipo As Integer, ByVal EstadoLineaCantada As Boolean, ByVal MostrarNoCantadasEnResumen As Boolean, ByVal NumFilasEnPantalla As Integer, ByVal NumColumnasEnPantalla As Integer, ByVal AvisosTPVEmpleado As Integer, ByVal AlReestablecerLinea As Integer, ByVal NombreParaTPV As String, ByVal AutoscrollComandaRemota As Boolean, ByVal ComandaRedondeada As Boolean, ByVal LineasVaciasEnResumen As Boolean, ByVal AutoscrollTipo As Integer, ByVal TipoLineaComandaVisual As Integer, ByVal NivelesMostrados As Integer, ByVal ColorFondoComanda As Integer, ByVal ColorFondoResumen As Integer, ByVal ComandasBarra_MonitorEntregas As Boolean, ByVal ComandasMesas_MonitorEntregas As Boolean, ByVal ComandasSDO_MonitorEntregas As Boolean, ByVal ComportamientoAlServirUltimaLinea As Integer, ByVal IdPantalla As Integer, ByVal EmpleadoDeLaComanda As Integer) As ConfiguracionMonitorRow
             Dim rowConfiguracionMonitorRow As ConfiguracionMonitorRow = CType(Me.NewRow,ConfiguracionMonitorRow)
-            Dim columnValuesArray() As Object = New Object() {Codigo, ComportamientoCambios, BorrarMesasFacturadas, OrdenacionComandas, RutaSonidoNuevaComanda, RutaSonidoModificacionComanda, MostrarResumen, ExpandirResumen, RutaSonidoAviso, ColorPorNivel, ColorPorNivelEnSublineas, MostrarCabeceraDeNivel, MostrarEmpleadoApertura, TipoNumeracionesVisibles, AvisosTPVTipo, EstadoLineaCantada, MostrarNoCantadasEnResumen, NumFilasEnPantalla, NumColumnasEnPantalla, AvisosTPVEmpleado, AlReestablecerLinea, NombreParaTPV, AutoscrollComandaRemota, ComandaRedondeada, LineasVaciasEnResumen, AutoscrollTipo, TipoLineaComandaVisual, NivelesMostrados, ColorFondoComanda, ColorFondoResumen, ComandasBarra_MonitorEntregas, ComandasMesas_MonitorEntregas, ComandasSDO_MonitorEntregas, ComportamientoAlServirUltimaLinea, IdPantalla, XXX}
+            Dim columnValuesArray() As Object = New Object() {Codigo, ComportamientoCambios, BorrarMesasFacturadas, OrdenacionComandas, RutaSonidoNuevaComanda, RutaSonidoModificacionComanda, MostrarResumen, ExpandirResumen, RutaSonidoAviso, ColorPorNivel, ColorPorNivelEnSublineas, MostrarCabeceraDeNivel, MostrarEmpleadoApertura, TipoNumeracionesVisibles, AvisosTPVTipo, EstadoLineaCantada, MostrarNoCantadasEnResumen, NumFilasEnPantalla, NumColumnasEnPantalla, AvisosTPVEmpleado, AlReestablecerLinea, NombreParaTPV, AutoscrollComandaRemota, ComandaRedondeada, LineasVaciasEnResumen, AutoscrollTipo, TipoLineaComandaVisual, NivelesMostrados, ColorFondoComanda, ColorFondoResumen, ComandasBarra_MonitorEntregas, ComandasMesas_MonitorEntregas, ComandasSDO_MonitorEntregas, ComportamientoAlServirUltimaLinea, IdPantalla, EmpleadoDeLaComanda}
             rowConfiguracionMonitorRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowConfiguracionMonitorRow)
             Return rowConfiguracionMonitorRow
@@ -6248,7 +6248,7 @@ Partial Public Class DsConfigCocina
             MyBase.Columns.Add("ComandasSDO_MonitorEntregas", GetType(Boolean))
             MyBase.Columns.Add("ComportamientoAlServirUltimaLinea", GetType(Integer))
             MyBase.Columns.Add("IdPantalla", GetType(Integer))
-            MyBase.Columns.Add("XXX", GetType(Integer))
+            MyBase.Columns.Add("EmpleadoDeLaComanda", GetType(Integer))
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, True))
             Me.columnCodigo.AllowDBNull = False
             MyBase.Columns("ComportamientoCambios").AllowDBNull = False
@@ -6285,7 +6285,7 @@ Partial Public Class DsConfigCocina
             MyBase.Columns("ComandasSDO_MonitorEntregas").AllowDBNull = False
             MyBase.Columns("ComportamientoAlServirUltimaLinea").AllowDBNull = False
             MyBase.Columns("IdPantalla").AllowDBNull = False
-            MyBase.Columns("XXX").AllowDBNull = False
+            MyBase.Columns("EmpleadoDeLaComanda").AllowDBNull = False
         End Sub
 
         Public Function NewConfiguracionMonitorRow() As ConfiguracionMonitorRow
@@ -6986,15 +6986,6 @@ Partial Public Class DsConfigCocina
             End Get
             Set
                 Me("IdPantalla") = value
-            End Set
-        End Property
-
-        Public Property XXX() As Integer
-            Get
-                Return CType(Me("XXX"),Integer)
-            End Get
-            Set
-                Me("XXX") = value
             End Set
         End Property
 
@@ -9179,6 +9170,7 @@ Partial Public Class DsEmisionCocina
         Private columnNumComanda As Global.System.Data.DataColumn
         Private columnNivel As Global.System.Data.DataColumn
         Private columnDescripcion As Global.System.Data.DataColumn
+        Private columnEstado As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -9212,6 +9204,12 @@ Partial Public Class DsEmisionCocina
             End Get
         End Property
 
+        Public ReadOnly Property EstadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEstado
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(False)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -9229,9 +9227,9 @@ Partial Public Class DsEmisionCocina
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddNivelesRow(ByVal IdEmisor As String, ByVal NumComanda As Decimal, ByVal Nivel As Integer, ByVal Descripcion As String, ByVal XXX As Integer) As NivelesRow
+        Public Overloads Function AddNivelesRow(ByVal IdEmisor As String, ByVal NumComanda As Decimal, ByVal Nivel As Integer, ByVal Descripcion As String, ByVal Estado As Integer) As NivelesRow
             Dim rowNivelesRow As NivelesRow = CType(Me.NewRow,NivelesRow)
-            Dim columnValuesArray() As Object = New Object() {IdEmisor, NumComanda, Nivel, Descripcion, XXX}
+            Dim columnValuesArray() As Object = New Object() {IdEmisor, NumComanda, Nivel, Descripcion, Estado}
             rowNivelesRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowNivelesRow)
             Return rowNivelesRow
@@ -9256,6 +9254,7 @@ Partial Public Class DsEmisionCocina
             Me.columnNumComanda = MyBase.Columns("NumComanda")
             Me.columnNivel = MyBase.Columns("Nivel")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnEstado = MyBase.Columns("Estado")
         End Sub
 
         Private Sub InitClass()
@@ -9267,13 +9266,14 @@ Partial Public Class DsEmisionCocina
             MyBase.Columns.Add(Me.columnNivel)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            MyBase.Columns.Add("XXX", GetType(Integer))
+            Me.columnEstado = New Global.System.Data.DataColumn("Estado", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEstado)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdEmisor, Me.columnNumComanda, Me.columnNivel}, True))
             Me.columnIdEmisor.AllowDBNull = False
             Me.columnNumComanda.AllowDBNull = False
             Me.columnNivel.AllowDBNull = False
             Me.columnDescripcion.AllowDBNull = False
-            MyBase.Columns("XXX").AllowDBNull = False
+            Me.columnEstado.AllowDBNull = False
         End Sub
 
         Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
@@ -9849,12 +9849,12 @@ Partial Public Class DsEmisionCocina
             End Set
         End Property
 
-        Public Property XXX() As Integer
+        Public Property Estado() As Integer
             Get
-                Return CType(Me("XXX"),Integer)
+                Return CType(Me(Me.tableNiveles.EstadoColumn),Integer)
             End Get
             Set
-                Me("XXX") = value
+                Me(Me.tableNiveles.EstadoColumn) = value
             End Set
         End Property
 
