@@ -165,6 +165,8 @@ namespace Infragistics.Win.UltraWinGrid
         public object ListObject { get; }
         public CellsCollection Cells { get { return cells ?? (cells = new CellsCollection(this)); } }
         public UltraGridRow ParentRow { get { return ParentCollection?.ParentRow; } }
+        /// <summary>Expands every row above this one, so it can be seen.</summary>
+        public void ExpandAncestors() { for (var p = ParentRow; p != null; p = p.ParentRow) p.Expanded = true; }
         public int Index { get { return ParentCollection == null ? -1 : ParentCollection.IndexOf(this); } }
         public int ListIndex { get { return Index; } }
         public int VisibleIndex { get { return ParentCollection == null ? -1 : ParentCollection.VisibleIndexOf(this); } }
@@ -287,6 +289,7 @@ namespace Infragistics.Win.UltraWinGrid
             }
         }
         public int Count { get { return List.Count; } }
+        public UltraGridChildBand[] All { get { return List.ToArray(); } }
         public UltraGridChildBand this[int index] { get { return List[index]; } }
         public UltraGridChildBand this[string key] { get { return List.Find(c => string.Equals(c.Key, key, StringComparison.OrdinalIgnoreCase)); } }
         public UltraGridChildBand this[UltraGridBand band] { get { return List.Find(c => c.Band == band); } }
