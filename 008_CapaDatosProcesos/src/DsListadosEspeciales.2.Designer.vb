@@ -3,15 +3,6 @@ Option Explicit On
 
 Imports System
 
-'''<summary>
-'''Represents a strongly typed in-memory cache of data.
-'''</summary>
-<Global.System.Serializable(),  _
- Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
- Global.System.ComponentModel.ToolboxItem(true),  _
- Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
- Global.System.Xml.Serialization.XmlRootAttribute("DsListadosEspeciales"),  _
- Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class DsListadosEspeciales
     Inherits Global.System.Data.DataSet
     

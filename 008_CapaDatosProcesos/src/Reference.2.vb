@@ -35,9 +35,6 @@ Public Class ModuloPomoWebservicesClient
 
 End Class
 
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
-Public Delegate Sub PurchaseTransactionCompletedEventHandler(ByVal sender As Object, ByVal e As PurchaseTransactionCompletedEventArgs)
-
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
  System.ComponentModel.DesignerCategoryAttribute("code")>  _
@@ -64,9 +61,6 @@ Public Class PurchaseTransactionCompletedEventArgs
         End Get
     End Property
 End Class
-
-<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0")>  _
-Public Delegate Sub PurchaseTransactionResultEventHandler(ByVal sender As Object, ByVal e As PurchaseTransactionResultEventArgs)
 
 <System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.8.3752.0"),  _
  System.Diagnostics.DebuggerStepThroughAttribute(),  _
