@@ -9,7 +9,7 @@ Imports CapaDatos
 ''' Obtiene formato y datos de rejilla del SSPG perfil artículo.
 ''' </summary>
 Partial Public Class ArticleGridColumnsCommand
-    Inherits RenverelSocketCommand(Of wsInputFormatList, wsOutputFormatList)
+    Inherits BdpSocketCommand(Of wsInputFormatList, wsOutputFormatList)
 
     ''' <summary>
     ''' Define las columnas, cabeceras, ordenación, anchuras, longitudes y visibilidad de la rejilla.

@@ -3,7 +3,7 @@ Imports LantaZa
 Imports Traducs.Traducs
 
 Partial Public Class ArticleGridColumnsCommand
-    Inherits RenverelSocketCommand(Of WebLink_ComandosEncriptados_InOut.wsInputFormatList, WebLink_ComandosEncriptados_InOut.wsOutputFormatList)
+    Inherits BdpSocketCommand(Of WebLink_ComandosEncriptados_InOut.wsInputFormatList, WebLink_ComandosEncriptados_InOut.wsOutputFormatList)
 
     ''' <summary>
     ''' Fills Output.Columns with the article grid's columns, then sets each column's caption,

@@ -331,4 +331,12 @@ Public Class CreateCustomerCommand
             End If
         End Using
     End Sub
+
+    Public Overrides Function CrearObjetoSalida(sError As String) As wsOutputCreateCustomer
+        Return New wsOutputCreateCustomer With {.ErrorMessage = sError}
+    End Function
+
+    Public Overrides Sub onDispose()
+    End Sub
+
 End Class

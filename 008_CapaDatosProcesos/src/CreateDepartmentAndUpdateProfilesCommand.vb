@@ -6,7 +6,7 @@ Imports BrabeRo.WebLink_Comandos_InOut
 ''' </summary>
 Public Class CreateDepartmentAndUpdateProfilesCommand
 
-    Inherits CapaUtil.RenverelSocketCommand(Of wsInputCreateDepartmentAndUpdateProfiles, wsOutputCreateDepartmentAndUpdateProfiles)
+    Inherits CapaUtil.BdpSocketCommand(Of wsInputCreateDepartmentAndUpdateProfiles, wsOutputCreateDepartmentAndUpdateProfiles)
 
     Public Overrides ReadOnly Property sID As String
         Get

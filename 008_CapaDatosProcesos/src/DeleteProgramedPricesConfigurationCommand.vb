@@ -5,6 +5,6 @@ Imports CapaUtil
 ''' Declares only its input and output types for deleting programmed price configurations.
 ''' </summary>
 Public Class DeleteProgramedPricesConfigurationCommand
-    Inherits RenverelSocketCommand(Of wsInputDeleteProgramedPricesConfiguration, wsOutputDeleteProgramedPricesConfiguration)
+    Inherits BdpSocketCommand(Of wsInputDeleteProgramedPricesConfiguration, wsOutputDeleteProgramedPricesConfiguration)
 
 End Class

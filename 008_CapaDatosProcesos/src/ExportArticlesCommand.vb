@@ -291,4 +291,11 @@ Partial Public Class ExportArticlesCommand
 		End With
 	End Sub
 
+	Public Overrides Function CrearObjetoSalida(sError As String) As wsOutputExportArticles
+		Return New wsOutputExportArticles With {.ErrorMessage = sError}
+	End Function
+
+	Public Overrides Sub onDispose()
+	End Sub
+
 End Class

@@ -101,4 +101,12 @@ Public Class GetIsModuleEnabledCommand
             oSalida.ErrorMessage = ex.Message
         End Try
     End Sub
+
+    Public Overrides Function CrearObjetoSalida(sError As String) As wsOutputGetIsModuleEnabled
+        Return New wsOutputGetIsModuleEnabled With {.ErrorMessage = sError}
+    End Function
+
+    Public Overrides Sub onDispose()
+    End Sub
+
 End Class

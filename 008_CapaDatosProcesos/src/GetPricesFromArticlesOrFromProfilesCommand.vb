@@ -8,7 +8,7 @@ Imports BrabeRo.WebLink_Enums
 ''' prices.
 ''' </summary>
 Public Class GetPricesFromArticlesOrFromProfilesCommand
-    Inherits CapaUtil.RenverelSocketCommand(Of wsInputGetPricesFromArticlesOrFromProfiles, wsOutputGetPricesFromArticlesOrFromProfiles)
+    Inherits CapaUtil.BdpSocketCommand(Of wsInputGetPricesFromArticlesOrFromProfiles, wsOutputGetPricesFromArticlesOrFromProfiles)
 
     Public Overrides ReadOnly Property sID As String
         Get
@@ -22,7 +22,7 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
     ''' <param name="entrada">Datos de llamada</param>
     ''' <param name="salida">Datos de respuesta
     ''' </param>
-    Public Overrides Sub EjecutarProceso(ByVal entrada As wsInputGetPricesFromArticlesOrFromProfiles, ByVal salida As wsOutputGetPricesFromArticlesOrFromProfiles, ByVal sesion As CapaUtil.IRenverelSocketSessionInfo)
+    Public Overrides Sub EjecutarProceso(ByVal entrada As wsInputGetPricesFromArticlesOrFromProfiles, ByVal salida As wsOutputGetPricesFromArticlesOrFromProfiles, ByVal sesion As CapaUtil.IBdpSocketSessionInfo)
         Dim registro As ServiceRegistry = ServiceRegistry.abwk()
         Dim deptoInicial As Integer = entrada.Dept1
         Dim deptoFinal As Integer = entrada.Dept2
@@ -362,4 +362,12 @@ Public Class GetPricesFromArticlesOrFromProfilesCommand
         Next
 
     End Sub
+
+    Public Overrides Function CrearObjetoSalida(sError As String) As wsOutputGetPricesFromArticlesOrFromProfiles
+        Return New wsOutputGetPricesFromArticlesOrFromProfiles With {.ErrorMessage = sError}
+    End Function
+
+    Public Overrides Sub onDispose()
+    End Sub
+
 End Class

@@ -4,6 +4,6 @@ Imports BrabeRo.WebLink_Comandos_InOut
 ''' Declares only its types and shares wsOutputGetProfilesList with the article variants.
 ''' </summary>
 Public Class GetProfilesListCreateDepartmentCommand
-    Inherits CapaUtil.RenverelSocketCommand(Of wsInputGetProfilesListCreateDepartment, wsOutputGetProfilesList)
+    Inherits CapaUtil.BdpSocketCommand(Of wsInputGetProfilesListCreateDepartment, wsOutputGetProfilesList)
 
 End Class

@@ -308,4 +308,11 @@ Public Class ModifyArticleOfProfileCommand
     End Sub
 #End Region
 
+    Public Overrides Function CrearObjetoSalida(sError As String) As BrabeRo.WebLink_Comandos_InOut.wsOutputModifyArticleOfProfile
+        Return New BrabeRo.WebLink_Comandos_InOut.wsOutputModifyArticleOfProfile With {.ErrorMessage = sError}
+    End Function
+
+    Public Overrides Sub onDispose()
+    End Sub
+
 End Class

@@ -228,5 +228,11 @@ Public Class RegularizationsCommand
 
     End Sub
 
+    Public Overrides Function CrearObjetoSalida(sError As String) As BrabeRo.WebLink_Comandos_InOut.wsOutputRegularizations
+        Return New BrabeRo.WebLink_Comandos_InOut.wsOutputRegularizations With {.ErrorMessage = sError}
+    End Function
+
+    Public Overrides Sub onDispose()
+    End Sub
 
 End Class

@@ -5,7 +5,7 @@ Imports LantaZa.WebLink_ComandosEncriptados_InOut
 ''' Answers send.reminder with the appointment reminder input and output types.
 ''' </summary>
 Public Class SendAppointmentReminderCommand2
-    Inherits CapaUtil.RenverelSocketCommand(Of wsInputSendAppointmentReminder, wsOutputSendAppointmentReminder)
+    Inherits CapaUtil.BdpSocketCommand(Of wsInputSendAppointmentReminder, wsOutputSendAppointmentReminder)
 
     Public Overrides ReadOnly Property sID As String
         Get

@@ -5,7 +5,7 @@ Imports LantaZa.WebLink_ComandosEncriptados_InOut
 ''' Answers synccreatepublish using the xws input and output types.
 ''' </summary>
 Public Class SyncCreatePublishCommand2
-    Inherits RenverelSocketCommand(Of xwsInputSyncCreatePublish, xwsOutputSyncCreatePublish)
+    Inherits BdpSocketCommand(Of xwsInputSyncCreatePublish, xwsOutputSyncCreatePublish)
 
     Public Overrides ReadOnly Property sID As String
         Get

@@ -5,7 +5,7 @@ Imports LantaZa.WebLink_ComandosEncriptados_InOut
 ''' Answers syncdeletepublish using the xws input and output types.
 ''' </summary>
 Public Class SyncDeletePublishCommand2
-    Inherits RenverelSocketCommand(Of xwsInputSyncDeletePublish, xwsOutputSyncDeletePublish)
+    Inherits BdpSocketCommand(Of xwsInputSyncDeletePublish, xwsOutputSyncDeletePublish)
 
     Public Overrides ReadOnly Property sID As String
         Get

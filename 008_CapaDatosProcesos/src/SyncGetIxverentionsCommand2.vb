@@ -5,7 +5,7 @@ Imports LantaZa.WebLink_ComandosEncriptados_InOut
 ''' Answers syncgetixverentions using the xws input and output types.
 ''' </summary>
 Public Class SyncGetIxverentionsCommand2
-    Inherits RenverelSocketCommand(Of xwsInputSyncGetIxverentions, xwsOutputSyncGetIxverentions)
+    Inherits BdpSocketCommand(Of xwsInputSyncGetIxverentions, xwsOutputSyncGetIxverentions)
 
     Public Overrides ReadOnly Property sID As String
         Get

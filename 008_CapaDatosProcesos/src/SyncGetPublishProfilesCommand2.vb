@@ -5,7 +5,7 @@ Imports LantaZa.WebLink_ComandosEncriptados_InOut
 ''' Answers syncgetpublishprofiles using the xws input and output types.
 ''' </summary>
 Public Class SyncGetPublishProfilesCommand2
-    Inherits RenverelSocketCommand(Of xwsInputSyncGetPublishProfiles, xwsOutputSyncGetPublishProfiles)
+    Inherits BdpSocketCommand(Of xwsInputSyncGetPublishProfiles, xwsOutputSyncGetPublishProfiles)
 
     Public Overrides ReadOnly Property sID As String
         Get

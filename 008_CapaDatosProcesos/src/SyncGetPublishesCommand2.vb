@@ -5,7 +5,7 @@ Imports LantaZa.WebLink_ComandosEncriptados_InOut
 ''' Answers syncgetpublishes using the xws input and output types.
 ''' </summary>
 Public Class SyncGetPublishesCommand2
-    Inherits RenverelSocketCommand(Of xwsInputSyncGetPublishes, xwsOutputSyncGetPublishes)
+    Inherits BdpSocketCommand(Of xwsInputSyncGetPublishes, xwsOutputSyncGetPublishes)
 
     Public Overrides ReadOnly Property sID As String
         Get

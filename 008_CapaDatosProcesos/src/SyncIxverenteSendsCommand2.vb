@@ -5,7 +5,7 @@ Imports LantaZa.WebLink_ComandosEncriptados_InOut
 ''' Answers syncixverentesends using the xws input and output types.
 ''' </summary>
 Public Class SyncIxverenteSendsCommand2
-    Inherits RenverelSocketCommand(Of xwsInputSyncIxverenteSends, xwsOutputSyncIxverenteSends)
+    Inherits BdpSocketCommand(Of xwsInputSyncIxverenteSends, xwsOutputSyncIxverenteSends)
 
     Public Overrides ReadOnly Property sID As String
         Get

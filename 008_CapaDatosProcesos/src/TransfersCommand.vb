@@ -245,4 +245,11 @@ Public Class TransfersCommand
 
     End Sub
 
+    Public Overrides Function CrearObjetoSalida(sError As String) As BrabeRo.WebLink_Comandos_InOut.wsOutputTransfers
+        Return New BrabeRo.WebLink_Comandos_InOut.wsOutputTransfers With {.ErrorMessage = sError}
+    End Function
+
+    Public Overrides Sub onDispose()
+    End Sub
+
 End Class

@@ -5,6 +5,6 @@ Imports CapaUtil
 ''' Declares only its input and output types for updating programmed price configurations.
 ''' </summary>
 Public Class UpdateProgramedPricesConfigurationCommand
-    Inherits RenverelSocketCommand(Of wsInputUpdateProgramedPricesConfiguration, wsOutputUpdateProgramedPricesConfiguration)
+    Inherits BdpSocketCommand(Of wsInputUpdateProgramedPricesConfiguration, wsOutputUpdateProgramedPricesConfiguration)
 
 End Class

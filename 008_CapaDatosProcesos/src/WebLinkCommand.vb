@@ -14,6 +14,6 @@ Imports SuperSocket
 ''' </summary>
 Public Class WebLinkCommand
 
-    Inherits CapaUtil.RenverelSocketCommand(Of BrabeRo.WebLink_Comandos_InOut.wsInputCallWaiter, BrabeRo.WebLink_Comandos_InOut.wsOutputCallWaiter)
+    Inherits CapaUtil.BdpSocketCommand(Of BrabeRo.WebLink_Comandos_InOut.wsInputCallWaiter, BrabeRo.WebLink_Comandos_InOut.wsOutputCallWaiter)
 
 End Class
