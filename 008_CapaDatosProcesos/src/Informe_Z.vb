@@ -2,7 +2,7 @@ Public Class SalesReports3
 ''' <summary>
 ''' Z report for a terminal and shift, written as fixed-width text lines.
 ''' </summary>
-Public Class CashCountReport
+Partial Public Class CashCountReport
     Inherits ParameterListing
 
     ''' <summary>

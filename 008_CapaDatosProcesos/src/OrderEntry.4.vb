@@ -19,7 +19,6 @@ Partial Public Class OrderEntry
     Private ExtraLines As List(Of DocumentTotals) = New List(Of DocumentTotals)()
     Private PaymentMethods2 As DsParametrosTpv.FormasDePagoDataTable = New DsParametrosTpv.FormasDePagoDataTable()
     Public LinePrices As Dictionary(Of Integer, Decimal) = New Dictionary(Of Integer, Decimal)()
-    Private IsReady As Boolean = False
     Private _submesaNumber As Integer = 0
 
     ''' <summary>

@@ -8,7 +8,7 @@ Partial Public Class SalesReports3
     ''' Prints the sales listing per group, with one line per shift and a grand total for each of
     ''' the two amounts at the end.
     ''' </summary>
-    Public Class GroupedReportPrinter
+    Partial Public Class GroupedReportPrinter
         Inherits ParameterListing
 
         ''' <summary>

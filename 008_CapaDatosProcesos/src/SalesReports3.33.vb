@@ -165,7 +165,7 @@ Partial Public Class SalesReports3
     ''' Builds the discounted-sales-by-product report. It reads discounted sale lines and folds them
     ''' into one report row per product and combination.
     ''' </summary>
-    Public Class DocumentLinesDataLoader
+    Partial Public Class DocumentLinesDataLoader
         Inherits ParameterListing
         ''' <summary>
         ''' The filter is assembled from the listing option (terminal range, terminal list or group)

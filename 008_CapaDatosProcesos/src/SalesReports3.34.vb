@@ -10,7 +10,7 @@ Partial Public Class SalesReports3
   ''' terminal range and service-area filter. Each row is then printed as a description line
   ''' followed by a figures line, and the listing ends with four totals.
   ''' </summary>
-  Public Class DocumentLinesDataLoader
+  Partial Public Class DocumentLinesDataLoader
 
     Inherits ParameterListing
     Protected Overrides Sub PrintDetailReport(ByVal trabajo As zClsListado.VarTrabajo,

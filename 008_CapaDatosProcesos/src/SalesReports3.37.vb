@@ -203,7 +203,7 @@ Partial Public Class SalesReports3
     ''' Fills vistaDeparPlus with one row per plain PLU and one per combined base or auxiliary PLU,
     ''' holding summed units and amount, for the chosen terminals, dates, shift and rooms.
     ''' </summary>
-    Public Class SalesReportDataLoader
+    Partial Public Class SalesReportDataLoader
         Inherits ParameterListing
 
         Protected Overrides Sub GenerarDatos()

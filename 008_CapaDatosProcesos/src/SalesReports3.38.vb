@@ -12,7 +12,7 @@ Public Class SalesReports3
     ''' Writes the ticket text for the item summary: company block, ranges, one line per item, then
     ''' the totals and closing lines.
     ''' </summary>
-    Public Class SalesReportDataLoader
+    Partial Public Class SalesReportDataLoader
         Inherits ParameterListing
 
         Protected Overrides Sub WriteListingHeader(ByVal Trabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal ImpGral As CapaUtil.zClsImpresionGeneral)

@@ -264,7 +264,7 @@ Partial Public Class SalesReports3
     ''' <summary>
     ''' Builds the cash box data: movements grouped by concept, plus a breakdown by payment method.
     ''' </summary>
-    Public Class CashBoxReport
+    Partial Public Class CashBoxReport
         Inherits ParameterListing
         ''' <summary>
         ''' The same terminal, date and shift condition is used for the grouped query, the line

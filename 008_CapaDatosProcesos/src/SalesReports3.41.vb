@@ -8,7 +8,7 @@ Partial Public Class SalesReports3
     ''' Cash box control listing: company header, filters, one balance line per sub-box and their
     ''' sum, then payment forms with units, description and amount, and their sum.
     ''' </summary>
-    Public Class CashBoxReport
+    Partial Public Class CashBoxReport
         Inherits ParameterListing
 
         Protected Overrides Sub WriteListing(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)

@@ -7,7 +7,7 @@ Public Class SalesReports3
     ''' <summary>
     ''' Daily summary listing; all of the data work happens in GenerarDatos.
     ''' </summary>
-    Public Class CashLinesReport
+    Partial Public Class CashLinesReport
         Inherits ParameterListing
 
         ''' <summary>

@@ -13,7 +13,7 @@ Public Class SalesReports3
     ''' Shift closing report: tax bases and rates by tax type, then cash in and out, then totals per
     ''' payment method.
     ''' </summary>
-    Public Class CashLinesReport
+    Partial Public Class CashLinesReport
         Inherits ParameterListing
 
         ''' <summary>

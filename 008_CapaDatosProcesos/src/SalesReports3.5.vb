@@ -159,7 +159,7 @@ Partial Public Class SalesReports3
         End Sub
     End Class
 
-    Class DepartmentDataSource
+    Partial Class DepartmentDataSource
 
         Inherits ParameterListing
 

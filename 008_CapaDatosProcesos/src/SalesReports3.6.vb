@@ -285,7 +285,7 @@ Partial Public Class SalesReports3
     ''' Prints the department listing as text: company data, filters, one line per department,
     ''' totals and footer texts.
     ''' </summary>
-    Public Class DepartmentDataSource
+    Partial Public Class DepartmentDataSource
 
         Inherits ParameterListing
 

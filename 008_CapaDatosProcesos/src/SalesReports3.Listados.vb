@@ -4,7 +4,7 @@ Partial Public Class SalesReports3
     ''' Shift-closing report: reads the till closing for the selected terminal and date, then fills
     ''' the main table and the breakdown, count and discrepancy subreports.
     ''' </summary>
-    Public Class CashCountReport : Inherits ParameterListing
+    Partial Public Class CashCountReport : Inherits ParameterListing
 
 #Region "Listados"
         'Cierre de turno

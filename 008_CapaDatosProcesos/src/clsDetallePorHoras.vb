@@ -496,7 +496,7 @@ End Class
 ''' Same selection and merge as HourlyPluPrintReport, written into azet and linked without a
 ''' PrintReport override of its own. Keep both copies in step.
 ''' </summary>
-Public Class GroupedReportPrinter
+Partial Public Class GroupedReportPrinter
 Inherits ParameterListing
 
     ''' <summary>
