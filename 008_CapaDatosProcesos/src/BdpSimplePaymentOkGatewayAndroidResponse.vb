@@ -1,4 +1,4 @@
-Imports PaymentGatewayManager
+Imports CapaDatosProcesos.PaymentGatewayManager
 Imports Newtonsoft.Json
 
 ''' <summary>

@@ -2,7 +2,7 @@ Imports CapaDatos
 Imports CapaDatosProcesos.Honei
 Imports CapaDatosProcesos.PasarelasPago.Impresion
 Imports CapaUtil
-Imports PaymentGatewayManager
+Imports CapaDatosProcesos.PaymentGatewayManager
 Imports Newtonsoft.Json
 Imports Perifericos.CajonAutomatico.Prosegur
 Imports System.Net.Http

@@ -1,4 +1,4 @@
-Imports PaymentGatewayManager
+Imports CapaDatosProcesos.PaymentGatewayManager
 Imports System.IO
 Imports System.Drawing.Printing
 Imports System.Net.Sockets
