@@ -83,7 +83,6 @@ Partial Public Class ConsumptionPieForm
     Friend WithEvents _panelButtons As Panel
     Friend WithEvents _buttonPrint As BotonNaranja
     Friend WithEvents _buttonPreview As BotonNaranja
-    Friend WithEvents _calculator As CapaUtil.zCalculadora
     Friend WithEvents _labelGroup As Label
     Friend WithEvents _labelGroupValue As Label
     Friend WithEvents _labelGroupPrevious As Label
@@ -98,7 +97,6 @@ Partial Public Class ConsumptionPieForm
     Friend WithEvents _labelWarning As Label
     Friend WithEvents _labelCashier As Label
     Friend WithEvents _formatInfo As TellaNoLabelFormat
-    Friend WithEvents _searchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _formatSearch As TellaNoLabelFormat
     Friend WithEvents _labelSearch As Label
     Friend WithEvents _formatFilter As TellaNoLabelFormat

@@ -18,7 +18,6 @@ Partial Public Class DocumentGridForm
     Friend WithEvents _headerPanel As System.Windows.Forms.Panel
     Friend WithEvents _confirmButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _cancelButton As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _touchKeyboard As CapaUtil.zTecladoTactil
     Friend WithEvents _codeTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _codeLabel As System.Windows.Forms.Label
     Friend WithEvents _clearButton As CapaUtil.TellaNoBotonSinFoco
@@ -29,17 +28,11 @@ Partial Public Class DocumentGridForm
     Friend WithEvents _detailFormat As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _summaryFormat As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _totalCaptionLabel As System.Windows.Forms.Label
-    Friend WithEvents _totalLabel As System.Windows.Forms.Label
-    Friend WithEvents _taxLabel As System.Windows.Forms.Label
-    Friend WithEvents _discountLabel As System.Windows.Forms.Label
-    Friend WithEvents _subtotalLabel As System.Windows.Forms.Label
     Friend WithEvents _changeLabel As System.Windows.Forms.Label
-    Friend WithEvents _amountFormat As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _amountLabel As System.Windows.Forms.Label
     Friend WithEvents _receivedLabel As System.Windows.Forms.Label
     Friend WithEvents _paidLabel As System.Windows.Forms.Label
     Friend WithEvents _pendingLabel As System.Windows.Forms.Label
-    Friend WithEvents _dateLabel As System.Windows.Forms.Label
     Friend WithEvents _timeLabel As System.Windows.Forms.Label
     Friend WithEvents _terminalLabel As System.Windows.Forms.Label
     Friend WithEvents _tableLabel As System.Windows.Forms.Label
@@ -47,13 +40,9 @@ Partial Public Class DocumentGridForm
     Friend WithEvents _receiptLabel As System.Windows.Forms.Label
     Friend WithEvents _notesLabel As System.Windows.Forms.Label
     Friend WithEvents _statusLabel As System.Windows.Forms.Label
-    Friend WithEvents _previousButton As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _nextButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _documentGrid As CapaUtil.TellaNoGrid
     Friend WithEvents _documentBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _documentsDataSet As CapaDatos.DsDocumentos
     Friend WithEvents _terminalBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _totalFormat As CapaUtil.TellaNoLabelFormat
 
     ''' <summary>
     ''' These two fields are not WithEvents, so no Handles clause can attach to them. They start as

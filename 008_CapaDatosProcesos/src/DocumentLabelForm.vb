@@ -22,11 +22,8 @@ Partial Public Class DocumentLabelForm
     ''' Both grids read through binding sources, so the current position in a binding source decides
     ''' which document row the bound controls show.
     ''' </summary>
-    Friend WithEvents _documentsDataSet As CapaDatos.DsDocumentos
-    Friend WithEvents _documentsGrid As CapaUtil.TellaNoGrid
     Friend WithEvents _printButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _closeButton As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _documentsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _terminalsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _documentGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents _documentLabel1 As System.Windows.Forms.Label
@@ -105,18 +102,6 @@ Partial Public Class DocumentLabelForm
     Friend WithEvents _valueFormat7 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _valueFormat8 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _valueFormat9 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat10 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat11 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat12 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat13 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat14 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat15 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat16 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat17 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat18 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat19 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat20 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _valueFormat21 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _valueFormat22 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _valueLabel As System.Windows.Forms.Label
     Friend WithEvents _valueFormat23 As CapaUtil.TellaNoLabelFormat

@@ -11,7 +11,6 @@ Partial Public Class IvaDocumentForm
     ''' WithEvents lets handlers bind through Handles clauses, so assigning a new control to one of
     ''' these fields moves those handlers to it, and assigning Nothing detaches them.
     ''' </summary>
-    Friend WithEvents _headerPanel As System.Windows.Forms.Panel
     Friend WithEvents _titleLabel As System.Windows.Forms.Label
     Friend WithEvents _subtitleLabel As System.Windows.Forms.Label
     Friend WithEvents _cancelButton As CapaUtil.TellaNoBotonSinFoco
@@ -37,12 +36,10 @@ Partial Public Class IvaDocumentForm
     Friend WithEvents _nextButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _lastButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _goToButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _gridPanel As System.Windows.Forms.Panel
     Friend WithEvents _documentGrid As CapaUtil.TellaNoGrid
     Friend WithEvents _documentBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _documentDataSet As CapaDatos.DsDocumentos
     Friend WithEvents _editButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _printButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _totalFormatLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _totalValueLabel As System.Windows.Forms.Label
     Friend WithEvents _taxFormatLabel As CapaUtil.TellaNoLabelFormat
@@ -59,8 +56,6 @@ Partial Public Class IvaDocumentForm
     Friend WithEvents _exportButton As CapaRecursos.BotonNaranja
     Friend WithEvents _detailsGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents _summaryPanel As System.Windows.Forms.Panel
-    Friend WithEvents _summaryLabel As System.Windows.Forms.Label
-    Friend WithEvents _searchButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _messageLabel As System.Windows.Forms.Label
     Friend WithEvents _linesBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _taxBindingSource As System.Windows.Forms.BindingSource
