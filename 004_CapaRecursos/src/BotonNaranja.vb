@@ -75,12 +75,14 @@ Public Class BotonNaranja : Inherits UserControl
         Aplicar = 1
         Boton_Aceptar = 1
         aceptarNaranja = 1
+        botonOK = 1
         Aspa = 2
         No = 2
         XCancelar = 2
         ic_cancel = 2
         Boton_Cancelar = 2
         cancelarNaranja = 2
+        botonCancelar = 2
         Cerrar = 3
         SalirPrograma = 3
         Interrogacion = 4
