@@ -31,6 +31,9 @@ Partial Public Class zClsAplicacion
             Public Enum EnumTipoConexionDatos
                 SQLBrowser = 0
                 TcpDirecta = 1
+                ' Names the callers of 040, 031 and 058 use: a SQL Server reached by its name.
+                SQL = SQLBrowser
+                SQLServer = SQLBrowser
             End Enum
 
             ''' <summary>

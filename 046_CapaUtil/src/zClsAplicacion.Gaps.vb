@@ -50,6 +50,18 @@ Partial Public Class zClsAplicacion
                 If Not dr.IsDescripcionNull Then DescripcionConexion = dr.Descripcion
             End Sub
 
+            ''' <summary>
+            ''' A connection named by its callers (040, 031, 058): type, description, server and
+            ''' database; a port given means a direct TCP connection on that port.
+            ''' </summary>
+            Public Sub New(tipo As EnumTipoConexionDatos, descripcion As String, servidor As String, baseDatos As String, Optional puerto As Integer = 0)
+                TipoConexionDatos = If(puerto > 0, EnumTipoConexionDatos.TcpDirecta, tipo)
+                DescripcionConexion = descripcion
+                Maquina = servidor
+                BaseDatosConexion = baseDatos
+                PuertoConexion = puerto
+            End Sub
+
             Public Function CadenaConexionBD() As String
                 Return CadenaConexionBD(BaseDatosConexion, True)
             End Function
