@@ -1,0 +1,42 @@
+// Stand-in for the Windows Media Player ActiveX control (AxWMPLib.AxWindowsMediaPlayer), which
+// can't be had here: a plain control with the members Back end's callers use. It plays nothing;
+// it keeps the media URL its callers set.
+using System.ComponentModel;
+using System.Windows.Forms;
+
+namespace AxWMPLib
+{
+    public class AxWindowsMediaPlayer : Control, ISupportInitialize
+    {
+        private readonly WMPLib.IWMPControls controls = new WMPLib.IWMPControls();
+
+        /// <summary>The control's saved ActiveX state (kept, not read).</summary>
+        public AxHost.State OcxState { get; set; }
+
+        /// <summary>The media to play.</summary>
+        public string URL
+        {
+            get { return controls.CurrentUrl; }
+            set { controls.CurrentUrl = value ?? ""; }
+        }
+
+        public WMPLib.IWMPControls Ctlcontrols { get { return controls; } }
+
+        public void BeginInit() { }
+        public void EndInit() { }
+    }
+}
+
+namespace WMPLib
+{
+    /// <summary>Stand-in for the player's transport controls: there is no player, so they
+    /// play nothing.</summary>
+    public class IWMPControls
+    {
+        internal string CurrentUrl = "";
+
+        public void play() { }
+        public void pause() { }
+        public void stop() { }
+    }
+}
