@@ -108,6 +108,7 @@ Public Class BotonNaranja : Inherits UserControl
         Eliminar
         Flecha
         GUARDAR
+        Save = GUARDAR
         Imprimir
         Insertar
         Pasar

@@ -61,6 +61,13 @@ Public Module zModTipos
         PrecioAlmacenExtenso
         UdsAlmacenExtenso
         Porcentaje100
+        ' Names the callers of 040 use for the kinds above.
+        Texto = Ninguna
+        Opciones = Ninguna
+        Numerico = Unidades
+        Entero = Unidades
+        NumericoPositivo = Unidades
+        GridEditableCompleta = GridEditable
     End Enum
 
     ''' <summary>

@@ -22,6 +22,8 @@ Public Class TellaNoBotonSinFoco
         Cancelar = 2
         Salir = 3
         Ayuda = 4
+        ' The save button 040 names.
+        Guardar = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
     End Enum
 
     Sub New()

@@ -29,6 +29,8 @@ Public Class zMsgBox
         Pequenyo
         Medio
         Grande
+        ' The name 040's callers use for the plain information box.
+        Informacion = Pequenyo
     End Enum
 
     Public Class EstiloMsgBox
