@@ -248,7 +248,7 @@ Public Class FormConfiguracion
             Exit Sub
         End If
 
-        Dim cx As ConexRenverel.ConexionSQL = ClsInicializacion.GenerarCadenaConexion(r)
+        Dim cx As ConexBdp.ConexionSQL = ClsInicializacion.GenerarCadenaConexion(r)
 
 
         Dim Adapter As New LectorPrecioTableAdapter(cx)

@@ -70,7 +70,7 @@ Public Class ClsInfoPrecio
 
         ' -1 means no code could be extracted, so only the second lookup is tried.
         If Plu <> -1 Then
-            Dim Adap As New LectorPantallas.LectorPrecioTableAdapter
+            Dim Adap As New LectorPrecioTableAdapter
 
             'Como es Tyc, busco en la tabla de Tyc, porque es ahí donde he sacado el codigo alternativo extraido del PLU
             Adap.Fill(mDsLector.LectorPrecio_TYC, "*", "LectorPrecio_TYC", String.Format("CodigoAlternativoBDP = '{0}'", Plu))
@@ -84,7 +84,7 @@ Public Class ClsInfoPrecio
         'Si no lo he encontrado, el codigo puede ser el codigoAlternativoTYC
         'Esta asignado a un TYC pero no completo (con las TyC
         If dblPlu = 0 Then
-            Dim Adap As New LectorPantallas.LectorPrecioTableAdapter
+            Dim Adap As New LectorPrecioTableAdapter
 
             ' Single quotes are doubled so that the scanned text stays inside the filter
             ' literal.
@@ -110,7 +110,7 @@ Public Class ClsInfoPrecio
 
         'Si el Articulo lleva rebajas, busco cuantos ciclos de rebajas tiene aplicados.
         If mDrArt.Articulo_ConRebajas Then
-            Dim Adap As New LectorPantallas.LectorPrecioTableAdapter
+            Dim Adap As New LectorPrecioTableAdapter
             ' Rows with a null Cod_Articulo are also loaded, and only the first row returned
             ' is looked at.
             Adap.Fill(mDsLector.LectorPrecio_TemporadasRebajas, "*", "LectorPrecio_TemporadasRebajas", String.Format("Cod_Articulo ='{0}' OR Cod_Articulo IS NULL", mDrArt.Codigo))
@@ -240,7 +240,7 @@ Public Class ClsInfoPrecio
 
         'Si no es Tyc, o en caso de serlo no le han encontrado .
         If dblPlu = 0 Then
-            Dim AdapAlternativo As New LectorPantallas.LectorPrecioTableAdapter
+            Dim AdapAlternativo As New LectorPrecioTableAdapter
 
             AdapAlternativo.Fill(mDsLector.LectorPrecio_Alternativo, "*", "LectorPrecio_Alternativo", String.Format("Codigo_Alternativo = '{0}'", Replace(strCodPlu, "'", "''")))
             If mDsLector.LectorPrecio_Alternativo.Rows.Count > 0 Then
@@ -268,7 +268,7 @@ Public Class ClsInfoPrecio
         'Buscamos el artículo o artículo tYc.
         'Si no existe, habremos ya salido.
         'Tampoco se podrá vender, la tabla nos lo indicará.
-        Dim Adap As New LectorPantallas.LectorPrecioTableAdapter
+        Dim Adap As New LectorPrecioTableAdapter
         Adap.Fill(mDsLector.LectorPrecio_Articulos, "*", "LectorPrecio_Articulos", String.Format("Codigo = '{0}'", dblPlu))
         ' FindByCodigo needs Codigo to be the table's key. It returns Nothing when Fill
         ' brought no row.
@@ -285,7 +285,7 @@ Public Class ClsInfoPrecio
 
         Dim dblUdsTyC As Decimal = Nothing
         'Cargamos a continuación la info del artículo perfil.
-        Dim AdapTipoPrecio As New LectorPantallas.LectorPrecioTableAdapter
+        Dim AdapTipoPrecio As New LectorPrecioTableAdapter
         ' Only the first terminal row is used. A null price type falls back to the configured
         ' default, and a null date becomes today, which is the date the offer ranges are
         ' checked against.
@@ -295,7 +295,7 @@ Public Class ClsInfoPrecio
             If mDrTipoPrecio.IsTipo_PrecioNull Then mDrTipoPrecio.Tipo_Precio = Config.TipoPrecioDefecto
             If mDrTipoPrecio.IsFechaNull Then mDrTipoPrecio.Fecha = Date.Today
 
-            Dim AdapPerfil As New LectorPantallas.LectorPrecioTableAdapter
+            Dim AdapPerfil As New LectorPrecioTableAdapter
             AdapPerfil.Fill(mDsLector.LectorPrecio_ArticulosPerfil, "*", "LectorPrecio_ArticulosPerfil", String.Format("Perfil = '{0}' AND Cod_Articulo = '{1}'", mDrTipoPrecio.Perfil_Plus, dblPlu))
 
 
@@ -325,7 +325,7 @@ Public Class ClsInfoPrecio
     ''' markdowns (TyC only), extra points, then the plain price. Call ObtenerDatosPLU first,
     ''' because an empty message is taken to mean that mDrArt and mDrTipoPrecio are loaded.
     ''' </summary>
-    Public Sub GenerarPantalla(GeneradorPantallas As clases.IPantallas)
+    Public Sub GenerarPantalla(GeneradorPantallas As IPantallas)
         If mMensaje <> "" Then
             GeneradorPantallas.Mensaje(mMensaje)
             Exit Sub
