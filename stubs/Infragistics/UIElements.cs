@@ -12,6 +12,10 @@ namespace Infragistics.Win
         public List<UIElement> ChildElements { get; } = new List<UIElement>();
         public Rectangle Rect { get; set; }
         public Rectangle RectInsideBorders => Rectangle.Inflate(Rect, -1, -1);
+        /// <summary>What the element shows (a row, a cell...).</summary>
+        public object Context { get; set; }
+        public object GetContext(Type type) { return type.IsInstanceOfType(Context) ? Context : null; }
+        public virtual UIElement ElementFromPoint(Point point, UIElementInputType inputType) { return Rect.Contains(point) ? this : null; }
 
         public UIElement GetDescendant(Type type)
         {

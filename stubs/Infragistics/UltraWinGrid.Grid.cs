@@ -101,6 +101,9 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         internal DataGridView View { get { return view; } }
+        public bool SupportThemes { get; set; } = true;
+        internal void AutoSizeRow(UltraGridRow row) { int i = shown.IndexOf(row); if (i >= 0) view.AutoResizeRow(i); }
+        internal UltraGridRow RowAt(System.Drawing.Point p) { var hit = view.HitTest(p.X, p.Y); return ViewRow(hit.RowIndex); }
         public RowScrollRegion ActiveRowScrollRegion { get { return scrollRegion; } }
         public RowScrollRegionsCollection RowScrollRegions { get; }
         public ColScrollRegion ActiveColScrollRegion { get { return DisplayLayout.ColScrollRegions[0]; } }

@@ -175,7 +175,13 @@ namespace Infragistics.Win.UltraWinGrid
             get { return Grid != null && Grid.Selected.Rows.Contains(this); }
             set { if (Grid != null) Grid.Selected.Rows.Set(this, value); }
         }
-        public bool Activated { get { return Grid != null && Grid.ActiveRow == this; } }
+        public bool Activated
+        {
+            get { return Grid != null && Grid.ActiveRow == this; }
+            set { if (value && Grid != null) Grid.ActiveRow = this; }
+        }
+        /// <summary>Fits the row's height to its contents.</summary>
+        public void PerformAutoSize() { (Grid as UltraGrid)?.AutoSizeRow(this); }
         public bool IsActiveRow { get { return Activated; } }
         public Activation Activation { get; set; }
         public AppearanceBase Appearance { get { return appearance ?? (appearance = new Appearance()); } set { appearance = value; Grid?.InvalidateRow(this); } }
