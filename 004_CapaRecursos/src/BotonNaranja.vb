@@ -18,6 +18,7 @@ Public Class BotonNaranja : Inherits UserControl
         NuevaValoracion
         Personalizado
         Secundario
+        DevExpress
     End Enum
     Private xEstiloVisual As TipoEstiloVisual = TipoEstiloVisual.Naranja
     ''' <summary>
@@ -108,12 +109,19 @@ Public Class BotonNaranja : Inherits UserControl
         Eliminar
         Flecha
         GUARDAR
-        Save = GUARDAR
         Imprimir
         Insertar
         Pasar
         mas
         menos
+        ' Names 040's and 028's screens use for the icons above.
+        Save = GUARDAR
+        Acept = Aceptar
+        ImgCancelar = Cancelar
+        [Exit] = Salir
+        ImgGuardar = GUARDAR
+        ImgDelete = Eliminar
+        Delete = Eliminar
     End Enum
     Private xIcono As IconoBoton = IconoBoton.SinIcono     ' ICONO DEL BOTON
 

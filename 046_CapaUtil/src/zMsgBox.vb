@@ -31,6 +31,10 @@ Public Class zMsgBox
         Grande
         ' The name 040's callers use for the plain information box.
         Informacion = Pequenyo
+        ' The names 028's callers use for the plain and information boxes.
+        Normal = Medio
+        Informativo = Pequenyo
+        mbInformacion = Pequenyo
     End Enum
 
     Public Class EstiloMsgBox
