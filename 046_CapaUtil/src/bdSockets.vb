@@ -486,7 +486,7 @@ Public Class WCF_ServiceHost
 			If EnableMetadataPublishing Then
 				Dim behaviour = New ServiceMetadataBehavior()
 				behaviour.HttpGetEnabled = True
-				behaviour.MetadataExporter.PolicyVersion = PolicyVersion.Policy15
+				CObj(behaviour.MetadataExporter).PolicyVersion = PolicyVersion.Policy15 ' late-bound: Mono's WCF has no such setter, and an early-bound call fails the whole method there
 				HostServicio.Description.Behaviors.Add(behaviour)
 			End If
 
