@@ -4,7 +4,7 @@ Imports System.Threading.Tasks
 Imports System.Windows.Forms
 Imports Xunit
 
-' MelteTix: the "your turn" screen starts its WCF service on loopback and shows the turn it is sent.
+' MelteTix: the "your turn" screen shows the turn the point of sale sends it over WCF.
 Public Class MelteTixTests
 
     Private Shared Function PuertoLibre() As Integer
@@ -22,15 +22,13 @@ Public Class MelteTixTests
         ds.SegundaPantallaCabecera.AddSegundaPantallaCabeceraRow(1, "127.0.0.1", puerto, 1, False, -1, -1, False, 0, 20, 1, 0, -1)
         Using pantalla As New MelteTix.FormSegundaPantalla
             Assert.Equal("", pantalla.Seleccionar(ds))
-            ' The service object the WCF host dispatches to, called from a worker thread as the host does.
-            Dim envio = Task.Run(Sub() Call New MelteTix.SuTurnoService_Host().SuTurno("042", ""))
+            Dim envio = Task.Run(Sub() Call New MelteTix.SuTurnoFactory("127.0.0.1", puerto).GetClient().SuTurno("042", ""))
             Dim limite = Date.Now.AddSeconds(20)
             While Not envio.IsCompleted AndAlso Date.Now < limite
                 Application.DoEvents()
                 Threading.Thread.Sleep(10)
             End While
-            Assert.True(envio.IsCompleted)
-            envio.Wait()
+            Assert.True(envio.Wait(0))
             Assert.Equal("042", pantalla.Controls.Cast(Of Control)().First(Function(c) c.Name = "LabelSuTurno").Text)
             pantalla.Close()
         End Using

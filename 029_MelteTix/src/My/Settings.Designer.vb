@@ -2,7 +2,7 @@ Option Strict On
 Option Explicit On
 
 ' The project's settings (its settings file is not among the files): the last turn shown,
-' which the turn display stores and shows again when it starts.
+' which the turn display stores and shows again when it starts (0 before any turn).
 Namespace My
 
     Partial Friend NotInheritable Class MySettings
@@ -17,7 +17,7 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),
-         Global.System.Configuration.DefaultSettingValueAttribute("")>
+         Global.System.Configuration.DefaultSettingValueAttribute("0")>
         Public Property UltimoTurno() As String
             Get
                 Return CType(Me("UltimoTurno"), String)
