@@ -26,6 +26,7 @@ Public Class BotonNaranja : Inherits UserControl
         Nuevo
         Office2003
         Guindilla
+        DevExpress
     End Enum
     Private xEstiloVisual As TipoEstiloVisual = TipoEstiloVisual.Naranja
     ''' <summary>
@@ -83,12 +84,14 @@ Public Class BotonNaranja : Inherits UserControl
         Aplicar = 1
         Boton_Aceptar = 1
         aceptarNaranja = 1
+        botonOK = 1
         Aspa = 2
         No = 2
         XCancelar = 2
         ic_cancel = 2
         Boton_Cancelar = 2
         cancelarNaranja = 2
+        botonCancelar = 2
         Cerrar = 3
         SalirPrograma = 3
         Interrogacion = 4
@@ -150,6 +153,14 @@ Public Class BotonNaranja : Inherits UserControl
         MasFinAcceso = 200
         MenosInicioAcceso
         error1
+        ' Names 040's and 028's screens use for the icons above.
+        Save = GUARDAR
+        Acept = Aceptar
+        ImgCancelar = Cancelar
+        [Exit] = Salir
+        ImgGuardar = GUARDAR
+        ImgDelete = Eliminar
+        Delete = Eliminar
     End Enum
     Private xIcono As IconoBoton = IconoBoton.SinIcono     ' ICONO DEL BOTON
 

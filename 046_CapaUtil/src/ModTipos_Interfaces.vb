@@ -68,13 +68,19 @@ Public Module zModTipos
         Text = Ninguna
         CajadeTexto = Ninguna
         CajadeTextoEntero = Ninguna
-        Entero = Ninguna
         Grid_Entero = Ninguna
         txt_numerico = Ninguna
         Sin_restriccion = Ninguna
         TodoSQLSinAcentos = Ninguna
         Disenyo_Impresion_Grid = Ninguna
         auto_contador_IDCentro = Ninguna
+        ' Names the callers of 040 use for the kinds above.
+        Texto = Ninguna
+        Opciones = Ninguna
+        Numerico = Unidades
+        Entero = Unidades
+        NumericoPositivo = Unidades
+        GridEditableCompleta = GridEditable
     End Enum
 
     ''' <summary>

@@ -46,6 +46,8 @@ Public Class TellaNoBotonSinFoco
         Flecha = CapaRecursos.BotonNaranja.IconoBoton.Flecha
         FlechaMarca = CapaRecursos.BotonNaranja.IconoBoton.Flecha
         Empleado = 300
+        ' The save button 040 names.
+        Guardar = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
     End Enum
 
     Sub New()

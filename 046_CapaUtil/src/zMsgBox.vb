@@ -30,10 +30,15 @@ Public Class zMsgBox
         Medio
         Grande
         ' Names other parts (030, 040) use: the usual size.
-        Informacion = Medio
         Exclamacion = Medio
         Exclamation = Medio
         ModalSistema = Medio
+        ' The name 040's callers use for the plain information box.
+        Informacion = Pequenyo
+        ' The names 028's callers use for the plain and information boxes.
+        Normal = Medio
+        Informativo = Pequenyo
+        mbInformacion = Pequenyo
     End Enum
 
     Public Class EstiloMsgBox

@@ -12,6 +12,7 @@ namespace Infragistics.Win
         public List<UIElement> ChildElements { get; } = new List<UIElement>();
         public Rectangle Rect { get; set; }
         public Rectangle RectInsideBorders => Rectangle.Inflate(Rect, -1, -1);
+        public virtual UIElement ElementFromPoint(Point point, UIElementInputType inputType) { return Rect.Contains(point) ? this : null; }
 
         /// <summary>The object this element shows (a grid cell, row...), if it is of the given type.</summary>
         public object Context { get; set; }

@@ -101,6 +101,9 @@ namespace Infragistics.Win.UltraWinGrid
         }
 
         internal DataGridView View { get { return view; } }
+        public bool SupportThemes { get; set; } = true;
+        internal void AutoSizeRow(UltraGridRow row) { int i = shown.IndexOf(row); if (i >= 0) view.AutoResizeRow(i); }
+        internal UltraGridRow RowAt(System.Drawing.Point p) { var hit = view.HitTest(p.X, p.Y); return ViewRow(hit.RowIndex); }
         public RowScrollRegion ActiveRowScrollRegion { get { return scrollRegion; } }
         public RowScrollRegionsCollection RowScrollRegions { get; }
         public ColScrollRegion ActiveColScrollRegion { get { return DisplayLayout.ColScrollRegions[0]; } }
@@ -214,7 +217,6 @@ namespace Infragistics.Win.UltraWinGrid
         /// <summary>Stops and restarts the grid's painting around a batch of changes.</summary>
         public void BeginUpdate() { view.SuspendLayout(); SuspendLayout(); }
         public void EndUpdate() { ResumeLayout(); view.ResumeLayout(); view.Invalidate(); }
-        public bool SupportThemes { get; set; }
 
         private UltraGridCell ViewCell(int row, int column)
         {
@@ -535,6 +537,11 @@ namespace Infragistics.Win.UltraWinGrid
             if (grid == null || !Rect.Contains(point)) return null;
             var cell = grid.CellAt(point);
             return cell == null ? (Infragistics.Win.UIElement)this : new Infragistics.Win.UIElement { Rect = Rect, Context = cell };
+        }
+        /// <summary>The element at a point carries the row shown there as its context.</summary>
+        public override Infragistics.Win.UIElement ElementFromPoint(System.Drawing.Point point, Infragistics.Win.UIElementInputType inputType)
+        {
+            return new Infragistics.Win.UIElement { Context = grid?.RowAt(point), Rect = Rect };
         }
     }
 }
