@@ -550,8 +550,8 @@ Partial Public Class ArticleImporter3
                             ' code that Leer cannot read is labelled "Generica Cocina".
                             If impresora.Leer(salonFats.CampoCodigo(campo, 0)) Then
                                 impresoraAux.Descripcion = "IMPRESORA AUX" & linea
-                                If impresora.aiju.Nombre.Length > 20 Then
-                                    impresoraAux.Descripcion = impresora.aiju.Nombre.Substring(0, 20)
+                                If impresora.Impresora.Nombre.Length > 20 Then
+                                    impresoraAux.Descripcion = impresora.Impresora.Nombre.Substring(0, 20)
                                 End If
                             Else
                                 impresoraAux.Descripcion = "Generica Cocina"

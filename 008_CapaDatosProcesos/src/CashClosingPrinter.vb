@@ -11,7 +11,7 @@ Partial Public Class SalesReports3
         ''' sales, payment methods, VAT and staff. Each amount row is a label padded to Ancho - 12
         ''' plus a 12-character amount, so every row is exactly Ancho wide.
         ''' </summary>
-        Protected Overrides Sub WriteClosingReport(ByVal V As zClsListado.VarTrabajo, _
+        Protected Overrides Sub ImprimirListado(ByVal V As zClsListado.VarTrabajo, _
                                                    ByVal ConfGeneral As PrintSettings, _
                                                    ByVal IMP As zClsImpresionGeneral)
 
@@ -32,7 +32,7 @@ Partial Public Class SalesReports3
             Dim TURNO As String = ParametroSQL("TURNO").Replace("'", "")
             Dim TERMINAL As String = ParametroSQL("TERMINAL").Replace("'", "")
 
-            V.Ancho = Convert.ToInt32(ConfGeneral.Configuracion.Ancho_Caracteres)
+            V.Ancho = Convert.ToInt32(ConfGeneral.Impresora.Ancho_Caracteres)
 
             ' Widths below 56 are raised to 56, so a label always gets at least 44 characters. For
             ' example, a configured width of 48 prints rows of 44 + 12.

@@ -6,7 +6,7 @@ Partial Public Class SalesReports3
 
 #Region "FUNCIONES INFORMES RESUMIDAS BR"
 
-        Protected Overrides Sub WriteListingBody(VarTrabajo As CapaUtil.zClsListado.VarTrabajo, DeviceInfo As PrintSettings, ClsImp As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(VarTrabajo As CapaUtil.zClsListado.VarTrabajo, DeviceInfo As PrintSettings, ClsImp As CapaUtil.zClsImpresionGeneral)
             Dim FechaAnterior As Date = CDate("01/01/1500")
             Dim fila As CapaDatosProcesos.DsInformesDos.DtDocIvaFacRecRow
             Dim Cadena As String
@@ -26,7 +26,7 @@ Partial Public Class SalesReports3
             End If
 
             ' Definición Impresión
-            VarTrabajo.Ancho = Convert.ToInt32(DeviceInfo.aiju.Ancho_Caracteres)
+            VarTrabajo.Ancho = Convert.ToInt32(DeviceInfo.Impresora.Ancho_Caracteres)
 
             ' Widths below 56 characters are raised to 56, the width of the fixed-column detail
             ' lines and headings.

@@ -4,7 +4,7 @@ Imports CapaUtil.zClsListado
 Partial Public Class SalesReports3
     Public Class CommissionReport
         Inherits ParameterListing
-        Protected Overrides Sub WriteListingBody(ByVal work As VarTrabajo, ByVal settings As PrintSettings, ByVal printer As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal work As VarTrabajo, ByVal settings As PrintSettings, ByVal printer As zClsImpresionGeneral)
             Dim row As DsInformes.GeneralRow
             Dim line As String
             Dim value As String
@@ -16,7 +16,7 @@ Partial Public Class SalesReports3
             End If
             ' The width never drops below 56, even if the printer reports fewer characters, and
             ' the divider line always matches it.
-            work.Ancho = Convert.ToInt32(settings.aiju.Ancho_Caracteres)
+            work.Ancho = Convert.ToInt32(settings.Impresora.Ancho_Caracteres)
             If work.Ancho < 56 Then
                 work.Ancho = 56
             End If

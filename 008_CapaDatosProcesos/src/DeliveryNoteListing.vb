@@ -5,7 +5,7 @@ Partial Public Class SalesReports3
     Public Class DeliveryNoteListing
         Inherits ParameterListing
 
-        Protected Overrides Sub BuildReportBody(ByVal Var As zClsListado.VarTrabajo, ByVal iParamImp As PrintSettings, ByVal InforImp As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Var As zClsListado.VarTrabajo, ByVal iParamImp As PrintSettings, ByVal InforImp As zClsImpresionGeneral)
             Dim Linea As String
             Dim LineaL As String
             Dim LineaC As String
@@ -38,7 +38,7 @@ Partial Public Class SalesReports3
                 hay_que_numerar = True
             End If
 
-            Var.Ancho = Convert.ToInt32(iParamImp.aiju.Ancho_Caracteres)
+            Var.Ancho = Convert.ToInt32(iParamImp.Impresora.Ancho_Caracteres)
             ' The note line is 18+1+10+1+7+1+7+1+7 = 53 characters wide, so a width of at least 56
             ' keeps it on one printed line.
             If Var.Ancho < 56 Then Var.Ancho = 56

@@ -9,7 +9,7 @@ Partial Public Class SalesReports3
         ''' holds its invoices, totals, tax summary and payment-method summary. Company lines print
         ''' once at the top and a closing line once at the end.
         ''' </summary>
-        Protected Overrides Sub PrintListing(ByVal vt As CapaUtil.zClsListado.VarTrabajo, ByVal Impresora As PrintSettings, ByVal ig As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal vt As CapaUtil.zClsListado.VarTrabajo, ByVal Impresora As PrintSettings, ByVal ig As CapaUtil.zClsImpresionGeneral)
             Dim fechaAnterior As Date
             Dim cabecera As DsInformesPuente.DtDocCabe1Row
             Dim campo1 As String
@@ -33,7 +33,7 @@ Partial Public Class SalesReports3
                 hayQueNumerar = True
             End If
 
-            vt.Ancho = Convert.ToInt32(Impresora.DatosImpresora.Ancho_Caracteres)
+            vt.Ancho = Convert.ToInt32(Impresora.Impresora.Ancho_Caracteres)
             ' Widths below 56 characters are raised to 56 so the 48-character invoice line still
             ' fits. The dash rule uses the same width.
             If vt.Ancho < 56 Then vt.Ancho = 56

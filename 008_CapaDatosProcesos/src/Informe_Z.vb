@@ -10,7 +10,7 @@ Partial Public Class CashCountReport
     ''' collections section from the Codigo = 1 row, then payment methods, VAT detail and VAT
     ''' breakdown, each followed by its own total and a separator.
     ''' </summary>
-    Protected Overrides Sub WriteShiftReport(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal cfg As PrintSettings, ByVal Imp As CapaUtil.zClsImpresionGeneral)
+    Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal cfg As PrintSettings, ByVal Imp As CapaUtil.zClsImpresionGeneral)
         Dim drDeparPlus As DsInformes.DeparPlusRow
         Dim blnHayqNumerar As Boolean
         Dim blnHayqNumerarDos As Boolean
@@ -38,7 +38,7 @@ Partial Public Class CashCountReport
 
         ' Ancho comes from the printer settings. All centring, padding and the separator line
         ' depend on it.
-        VarTrabajo.Ancho = System.Convert.ToInt32(cfg.aiju.Ancho_Caracteres)
+        VarTrabajo.Ancho = System.Convert.ToInt32(cfg.Impresora.Ancho_Caracteres)
 
         ' Widths below 56 are raised to 56 because every amount line is a label padded to Ancho -
         ' 12 plus a 12-character amount. At 56 that gives a 44-character label and a 12-character

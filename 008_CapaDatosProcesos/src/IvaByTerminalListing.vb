@@ -5,7 +5,7 @@ Partial Public Class SalesReports3
     Public Class IvaByTerminalListing
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteIvaListing(ByVal Recor As CapaUtil.zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal m_clsImpresionGeneral As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Recor As CapaUtil.zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal m_clsImpresionGeneral As CapaUtil.zClsImpresionGeneral)
             ' Sentinel date meaning "no row seen yet". It is older than any real Fecha, so the
             ' checks before each daily flush skip it. 01/01 reads the same whether day or month
             ' comes first.
@@ -27,7 +27,7 @@ Partial Public Class SalesReports3
 
             If Me.ParametroSQL("HayQueNumerar") Then Numerando = True
 
-            Recor.Ancho = Convert.ToInt32(Config.aiju.Ancho_Caracteres)
+            Recor.Ancho = Convert.ToInt32(Config.Impresora.Ancho_Caracteres)
             ' A configured width below 56 characters is raised to 56. The column headers and the
             ' separator line use this width.
             If Recor.Ancho < 56 Then Recor.Ancho = 56

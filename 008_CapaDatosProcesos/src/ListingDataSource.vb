@@ -12,7 +12,7 @@ Partial Public Class SalesReports3
         ''' base, tax and total sums, a tax-rate summary and a payment-method summary. A closing
         ''' line ends the listing.
         ''' </summary>
-        Protected Overrides Sub PrintListing(VarTrabajo As CapaUtil.zClsListado.VarTrabajo, Configuracion As PrintSettings, zClsImp As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(VarTrabajo As CapaUtil.zClsListado.VarTrabajo, Configuracion As PrintSettings, zClsImp As CapaUtil.zClsImpresionGeneral)
             Dim Texto As String
 
             Dim FechaListado As Date

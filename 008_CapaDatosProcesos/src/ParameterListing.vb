@@ -4,6 +4,12 @@ Imports CapaUtil.zClsListado
 Partial Public Class ParameterListing
     Inherits ReportUtilCRXI.zClsListadoCrystal
 
+    ''' <summary>
+    ''' Writes the listing as text lines on a ticket printer; each report overrides it.
+    ''' </summary>
+    Protected Overridable Sub ImprimirListado(ByVal VTrabajo As zClsListado.VarTrabajo, ByVal Impresora As PrintSettings, ByVal ImpresionGeneral As zClsImpresionGeneral)
+    End Sub
+
     Partial Public Class ParameterPrompt
         Inherits PedirValorParametro
 

@@ -200,7 +200,7 @@ Partial Public Class PaymentMethodListing
 
 #Region "Definición del Informe"
 
-    Protected Overrides Sub WriteReport(ByVal Par As zClsListado.VarTrabajo, _
+    Protected Overrides Sub ImprimirListado(ByVal Par As zClsListado.VarTrabajo, _
                                         ByVal DtImpresora As PrintSettings, _
                                         ByVal oImp As zClsImpresionGeneral)
         Dim Serie As Integer = 0
@@ -229,7 +229,7 @@ Partial Public Class PaymentMethodListing
         End If
 
 
-        Par.Ancho = DtImpresora.aiju.Ancho_Caracteres
+        Par.Ancho = DtImpresora.Impresora.Ancho_Caracteres
         ' Width never drops below 56 characters. The widest detail line is about 40 characters,
         ' and the labelled totals need 31.
         If Par.Ancho < 56 Then

@@ -183,7 +183,7 @@ Partial Public Class SalesReports3
         End Sub
 
 
-        Protected Overrides Sub PrintReport(ByVal VarTrabajo As VarTrabajo, ByVal InformesConfig As PrintSettings, ByVal ImpresionGeneral As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As VarTrabajo, ByVal InformesConfig As PrintSettings, ByVal ImpresionGeneral As zClsImpresionGeneral)
 
             Dim DrGeneral As GeneralRow
             Dim Carac, Cadena, Cadena2, Cadena3 As String

@@ -13,7 +13,7 @@ Partial Public Class SalesReports3
         ''' grouped by terminal. Total is never reset between the two sections, so the grand total
         ''' covers both.
         ''' </summary>
-        Protected Overrides Sub PrintListing(ByVal Vt As CapaUtil.zClsListado.VarTrabajo, ByVal r As PrintSettings, ByVal obje As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Vt As CapaUtil.zClsListado.VarTrabajo, ByVal r As PrintSettings, ByVal obje As CapaUtil.zClsImpresionGeneral)
 
             Dim Total As Decimal
             Dim dw2 As CapaDatosProcesos.DsInformes.FpRow
@@ -28,7 +28,7 @@ Partial Public Class SalesReports3
                 Numerar = True
             End If
 
-            Vt.Ancho = CType(r.aiju.Ancho_Caracteres, Integer)
+            Vt.Ancho = CType(r.Impresora.Ancho_Caracteres, Integer)
             ' Narrower printers still get 56-character lines, so the fixed-width columns below
             ' always fit on one line.
             If Vt.Ancho < 56 Then Vt.Ancho = 56

@@ -11,7 +11,7 @@ Partial Public Class SalesReports3
         ''' closing footer line. Rows must arrive grouped by terminal for the totals to be per
         ''' terminal.
         ''' </summary>
-        Protected Overrides Sub WriteListing(ByVal VT As zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal im As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VT As zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal im As zClsImpresionGeneral)
             Dim Fila As CapaDatosProcesos.DsInformes.FpRow
             Dim STexto As String
             Dim STexto1 As String
@@ -28,7 +28,7 @@ Partial Public Class SalesReports3
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             ''' Cabecera
             ''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
-            VT.Ancho = Convert.ToInt32(Config.aiju.Ancho_Caracteres)
+            VT.Ancho = Convert.ToInt32(Config.Impresora.Ancho_Caracteres)
             ' Width never drops below 56 characters even if the printer setting is narrower. The
             ' dash rule is built from this width.
             If VT.Ancho < 56 Then VT.Ancho = 56

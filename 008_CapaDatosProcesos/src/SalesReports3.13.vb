@@ -13,7 +13,7 @@ Partial Public Class SalesReports3
         ''' grouped by date and shift, terminal totals and a payment-method breakdown), then overall
         ''' payment-method totals, bank deposits and a closing line.
         ''' </summary>
-        Protected Overrides Sub PrintCashRegisterListing(VarTrabajo As zClsListado.VarTrabajo, o_TpvTik As PrintSettings, Impresion As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(VarTrabajo As zClsListado.VarTrabajo, o_TpvTik As PrintSettings, Impresion As zClsImpresionGeneral)
             ' These three arrays are indexed by payment-method number, so methods must be numbered
             ' 0 to 99. They build up across all terminals and are never reset inside the terminal
             ' loop. Total_EntradaFp keeps the method number itself, not an amount.

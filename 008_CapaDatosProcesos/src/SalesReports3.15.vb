@@ -11,7 +11,7 @@ Partial Public Class SalesReports3
         ''' venue or group and per day, and finally the grand totals. Every line is written to zImp
         ''' in the order it must appear on the receipt.
         ''' </summary>
-        Protected Overrides Sub PrintListing(
+        Protected Overrides Sub ImprimirListado(
             ByVal UnVariablesTrabajo As CapaUtil.zClsListado.VarTrabajo,
             ByVal ConfiguracionImpresora As PrintSettings,
             ByVal zImp As CapaUtil.zClsImpresionGeneral)
@@ -29,7 +29,7 @@ Partial Public Class SalesReports3
                 HayQueNumerar = True
             End If
             '
-            UnVariablesTrabajo.Ancho = CInt(ConfiguracionImpresora.ConfiguracionImpresoraVenta.Ancho_Caracteres)
+            UnVariablesTrabajo.Ancho = CInt(ConfiguracionImpresora.Impresora.Ancho_Caracteres)
             ' Column widths below are fixed, so narrower printers are treated as 56 characters
             ' wide. The separator line is built from this width.
             If UnVariablesTrabajo.Ancho < 56 Then UnVariablesTrabajo.Ancho = 56

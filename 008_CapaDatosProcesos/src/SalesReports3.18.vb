@@ -11,7 +11,7 @@ Partial Public Class SalesReports3
         ''' totals and a summary by rate. It then writes a grand summary when there are several
         ''' terminals, and a closing line.
         ''' </summary>
-        Protected Overrides Sub WriteIvaReport(aIVar As zClsListado.VarTrabajo, aParAplic As PrintSettings, aImpresion As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(aIVar As zClsListado.VarTrabajo, aParAplic As PrintSettings, aImpresion As CapaUtil.zClsImpresionGeneral)
 
             ' 01/01/1500 marks that no day is buffered yet. It is never reset between terminals.
             ' The buffers are cleared at the end of each terminal, so nothing is carried over;
@@ -29,7 +29,7 @@ Partial Public Class SalesReports3
 
             ' The width is raised to at least 56 characters. The rule line and all centred text
             ' use this width.
-            aIVar.Ancho = Convert.ToInt32(aParAplic.aiju.Ancho_Caracteres)
+            aIVar.Ancho = Convert.ToInt32(aParAplic.Impresora.Ancho_Caracteres)
             If aIVar.Ancho < 56 Then
                 aIVar.Ancho = 56
             End If

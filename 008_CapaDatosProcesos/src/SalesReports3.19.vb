@@ -14,7 +14,7 @@ Partial Public Class SalesReports3
         ''' Writes the whole listing through xImpresoraGeneral, with one section per distinct
         ''' terminal found in azdk.
         ''' </summary>
-        Protected Overrides Sub PrintTerminalListing(xVartrabajo As VarTrabajo, xImpresora As PrintSettings, xImpresoraGeneral As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(xVartrabajo As VarTrabajo, xImpresora As PrintSettings, xImpresoraGeneral As zClsImpresionGeneral)
             Dim xRs As DsInformesPuente.DtDocIvaFacRow
             ' 01/01/1500 marks that no date has been seen yet. It is not reset per terminal. Since
             ' the buckets are cleared after each terminal, a date change on the first row of the
@@ -33,7 +33,7 @@ Partial Public Class SalesReports3
             Dim sTotalBase As Decimal
 
             If ParametroSQL("HayQueNumerar") Then HayQueNumerar = True
-            xVartrabajo.Ancho = Convert.ToInt32(xImpresora.aiju.Ancho_Caracteres)
+            xVartrabajo.Ancho = Convert.ToInt32(xImpresora.Impresora.Ancho_Caracteres)
             ' Width is never below 56 characters. The dash rule and the centred lines use it.
             If xVartrabajo.Ancho < 56 Then xVartrabajo.Ancho = 56
 

@@ -12,7 +12,7 @@ Partial Public Class SalesReports3
         ''' Writes the whole ticket, not only a heading: company block, filters, lines grouped by
         ''' Numerico5 with subtotals, grand totals and closing text.
         ''' </summary>
-        Protected Overrides Sub WriteHeader(ByVal VT As zClsListado.VarTrabajo, ByVal oConfImpresion As PrintSettings, ByVal oPDE As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VT As zClsListado.VarTrabajo, ByVal oConfImpresion As PrintSettings, ByVal oPDE As zClsImpresionGeneral)
 
             ' Imprimimos la cabecera del listado:
             Dim sCadena As String
@@ -21,7 +21,7 @@ Partial Public Class SalesReports3
 
             If CBool(ParametroSQL("HayQueNumerar")) Then bNumerado = True
 
-            VT.Ancho = CInt(oConfImpresion.IdListado.Ancho_Caracteres)
+            VT.Ancho = CInt(oConfImpresion.Impresora.Ancho_Caracteres)
             ' Each detail line is Ancho wide: n description, 1 space, 8 quantity, 1 space, 8
             ' amount, with n = Ancho - 18. At the minimum of 56, n = 38, and 38+1+8+1+8 = 56.
             If VT.Ancho < 56 Then VT.Ancho = 56

@@ -11,7 +11,7 @@ Partial Public Class SalesReports3
     Public Class DetailedReport
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteListing(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)
 
             Dim HayQueNumerar As Boolean = False
             ' The numbering flag comes from ParametroSQL, and CBool throws on text it can't
@@ -27,7 +27,7 @@ Partial Public Class SalesReports3
             Dim UnidadesVendidasFormateado As String
 
             ' Imprime los datos de la empresa en la cabecera
-            DatosImpresion.Ancho = Convert.ToInt32(Configuracion.ZonaImpresionActiva.Ancho_Caracteres)
+            DatosImpresion.Ancho = Convert.ToInt32(Configuracion.Impresora.Ancho_Caracteres)
             ' Family rows need this width. The first line is 18+1+5+1+6+1+5+1+3+1+4+1+3 = 50 and
             ' the second is 18+1+7+1+28 = 55, so a minimum of 56 keeps both on one printed row.
             If DatosImpresion.Ancho < 56 Then

@@ -9,7 +9,7 @@ Partial Public Class SalesReports3
         ''' by its order payments with hall, table, date and time, payment method, amount and
         ''' employee.
         ''' </summary>
-        Protected Overrides Sub WriteListingBody(ByVal Trabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Configuracion As PrintSettings, ByVal Impresora As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Trabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Configuracion As PrintSettings, ByVal Impresora As CapaUtil.zClsImpresionGeneral)
             Dim Fila As CapaDatosProcesos.DsInformesDos.DtPagosComandasRow
             Dim Cadena1 As String
             Dim Cadena2 As String

@@ -10,7 +10,7 @@ Partial Public Class SalesReports3
     Public Class GeneralListing
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteReport(ByVal Datos As CapaUtil.zClsListado.VarTrabajo, ByVal Printer As PrintSettings, ByVal ET As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Datos As CapaUtil.zClsListado.VarTrabajo, ByVal Printer As PrintSettings, ByVal ET As zClsImpresionGeneral)
             Dim dr As DsInformes.GeneralRow
             Dim D1 As String
             Dim D2 As String
@@ -175,7 +175,7 @@ Partial Public Class SalesReports3
     Public Class DeparPlusListing
         Inherits ListingReportBase
 
-        Protected Overrides Sub WriteReport(ByVal Datos As CapaUtil.zClsListado.VarTrabajo, ByVal Printer As PrintSettings, ByVal ET As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Datos As CapaUtil.zClsListado.VarTrabajo, ByVal Printer As PrintSettings, ByVal ET As zClsImpresionGeneral)
             Dim dr As DsInformes.DeparPlusRow
             Dim D1 As String
             Dim D2 As String

@@ -465,7 +465,7 @@ Partial Public Class SalesReports3
 		''' Prints the listing as fixed-width text: company header, parameters, one line per group
 		''' rate, totals, then the per-rate summary.
 		''' </summary>
-		Protected Overrides Sub WriteReportBody(vt As CapaUtil.zClsListado.VarTrabajo, config As PrintSettings, impresion As CapaUtil.zClsImpresionGeneral)
+		Protected Overrides Sub ImprimirListado(vt As CapaUtil.zClsListado.VarTrabajo, config As PrintSettings, impresion As CapaUtil.zClsImpresionGeneral)
 			Dim fechaAnterior As Date = CDate("01/01/1500")
 			Dim linea As CapaDatosProcesos.DsInformes.GeneralRow
 			Dim col1 As String
@@ -482,7 +482,7 @@ Partial Public Class SalesReports3
 
 			If CBool(ParametroSQL("HayQueNumerar")) Then numerar = True
 
-			vt.Ancho = CInt(config.aiju.Ancho_Caracteres)
+			vt.Ancho = CInt(config.Impresora.Ancho_Caracteres)
 			' Widths below 56 characters are raised to 56.
 			If vt.Ancho < 56 Then vt.Ancho = 56
 			vt.Ralla = New String("-"c, vt.Ancho)

@@ -127,7 +127,7 @@ Partial Public Class SalesReports3
         End Sub
 
 
-        Protected Overrides Sub PrintReport(ByVal tVars As CapaUtil.zClsListado.VarTrabajo, ByVal Ticket As PrintSettings, ByVal Imp As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal tVars As CapaUtil.zClsListado.VarTrabajo, ByVal Ticket As PrintSettings, ByVal Imp As CapaUtil.zClsImpresionGeneral)
 
             Dim Impresion As String, str1 As String, str2 As String, str3 As String, str4 As String, str5 As String, str6 As String, str7 As String
             Dim oDtGeneral As DsInformes.GeneralRow

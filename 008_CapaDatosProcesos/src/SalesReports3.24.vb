@@ -17,7 +17,7 @@ Partial Public Class SalesReports3
         ''' The header comes first, then one line per row. Totals are kept per Numerico1 only and
         ''' reset at every break, so no group-wide total is ever printed.
         ''' </summary>
-        Protected Overrides Sub PrintListing(ByVal VarTrabajo As zClsListado.VarTrabajo, ByVal infImp As PrintSettings, ByVal Report As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As zClsListado.VarTrabajo, ByVal infImp As PrintSettings, ByVal Report As zClsImpresionGeneral)
 
             Dim sCadAux1 As String, sCadAux2 As String, sCadAux3 As String
 

@@ -14,7 +14,7 @@ Partial Public Class SalesReports3
         ''' Writes the company and filter header, the detail lines sorted by quantity, the totals
         ''' and the closing lines.
         ''' </summary>
-        Protected Overrides Sub WriteReportBody(ByVal VarTrabajo As zClsListado.VarTrabajo, ByVal DDocumento As PrintSettings, ByVal Documento As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As zClsListado.VarTrabajo, ByVal DDocumento As PrintSettings, ByVal Documento As zClsImpresionGeneral)
             Dim Linea As CapaDatosProcesos.DsInformes.DeparPlusRow
             Dim Texto1 As String
             Dim Texto2 As String
@@ -26,7 +26,7 @@ Partial Public Class SalesReports3
                 HayQueNumerar = True
             End If
 
-            VarTrabajo.Ancho = Convert.ToInt32(DDocumento.DatosDocumento.Ancho_Caracteres)
+            VarTrabajo.Ancho = Convert.ToInt32(DDocumento.Impresora.Ancho_Caracteres)
             If VarTrabajo.Ancho < 56 Then VarTrabajo.Ancho = 56
 
             VarTrabajo.Ralla = New String("-"c, VarTrabajo.Ancho)
@@ -167,7 +167,7 @@ Partial Public Class SalesReports3
         ''' Writes the shared header, one block per date with per-line flags and reasons, the date
         ''' subtotals, then the legend.
         ''' </summary>
-        Protected Overrides Sub WriteReportBody(ByVal VarTrabajo As zClsListado.VarTrabajo, ByVal DDocumento As PrintSettings, ByVal Documento As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As zClsListado.VarTrabajo, ByVal DDocumento As PrintSettings, ByVal Documento As zClsImpresionGeneral)
             Dim Linea As CapaDatos.DsAnulaciones.AnulacionesRow
             Dim Texto1 As String
             Dim Texto2 As String
@@ -184,7 +184,7 @@ Partial Public Class SalesReports3
                 HayQueNumerar = True
             End If
 
-            VarTrabajo.Ancho = Convert.ToInt32(DDocumento.DatosDocumento.Ancho_Caracteres)
+            VarTrabajo.Ancho = Convert.ToInt32(DDocumento.Impresora.Ancho_Caracteres)
             If VarTrabajo.Ancho < 56 Then VarTrabajo.Ancho = 56
 
             VarTrabajo.Ralla = New String("-"c, VarTrabajo.Ancho)

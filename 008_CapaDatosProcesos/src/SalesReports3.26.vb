@@ -15,7 +15,7 @@ Partial Public Class SalesReports3
         ''' Prints the voided lines grouped by room and table, with a subtotal per group and a
         ''' legend of the void-type codes.
         ''' </summary>
-        Protected Overrides Sub PrintVoidedOrders(ByVal Ur As CapaUtil.zClsListado.VarTrabajo, ByVal Et As PrintSettings, ByVal Imp As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Ur As CapaUtil.zClsListado.VarTrabajo, ByVal Et As PrintSettings, ByVal Imp As zClsImpresionGeneral)
             Dim drAnulaciones As DsAnulaciones.AnulacionesRow
 
             Dim sSalon As String
@@ -35,7 +35,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("HayQueNumerar") Then bHayQueNumerar = True
 
             'Seteamos el ancho del listado
-            Ur.Ancho = Convert.ToInt32(Et.aiju.Ancho_Caracteres)
+            Ur.Ancho = Convert.ToInt32(Et.Impresora.Ancho_Caracteres)
             ' The width must stay at least 56 so the description column keeps 25 characters. A
             ' width below 31 would make the Substring below throw.
             If Ur.Ancho < 56 Then Ur.Ancho = 56

@@ -15,7 +15,7 @@ Partial Public Class SalesReports3
         ''' The detail lines need at least 56 characters of width. Rows must stay ordered by
         ''' Numerico3 and Numerico4, or the group name repeats.
         ''' </summary>
-        Protected Overrides Sub PrintContent(ByVal vt As VarTrabajo, ByVal ImpresoraP As PrintSettings, ByVal ListadoImpresion As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal vt As VarTrabajo, ByVal ImpresoraP As PrintSettings, ByVal ListadoImpresion As zClsImpresionGeneral)
             Dim xLiGeneral As DsInformes.GeneralRow
             Dim linea As String
             Dim Nombre As String
@@ -273,7 +273,7 @@ Partial Public Class SalesReports3
         ''' <summary>
         ''' Prints the half-hour rows followed by two totals: the number of tickets and the amount.
         ''' </summary>
-        Protected Overrides Sub PrintContent(ByVal vt As VarTrabajo, ByVal ImpresoraP As PrintSettings, ByVal ListadoImpresion As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal vt As VarTrabajo, ByVal ImpresoraP As PrintSettings, ByVal ListadoImpresion As zClsImpresionGeneral)
             Dim xLiDepPlus As DsInformes.DeparPlusRow
             Dim linea As String
             Dim Nombre As String

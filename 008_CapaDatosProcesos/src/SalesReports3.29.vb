@@ -14,7 +14,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class CashSummaryReport
         Inherits ParameterListing
-        Protected Overrides Sub PrintListing(vars As zClsListado.VarTrabajo, cfg As PrintSettings, impresion As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(vars As zClsListado.VarTrabajo, cfg As PrintSettings, impresion As zClsImpresionGeneral)
             Dim Dr As DsInformes.GeneralRow
             Dim DrL As DsCaja.Caja_LineasRow
             Dim DrFp As DsInformes.FpRow
@@ -41,7 +41,7 @@ Partial Public Class SalesReports3
                 HayQueNumerarDos = True
             End If
 
-            vars.Ancho = CInt(cfg.aiju.Ancho_Caracteres)
+            vars.Ancho = CInt(cfg.Impresora.Ancho_Caracteres)
             ' The configured width is raised to at least 56 characters, so a 40-character printer
             ' setting still yields 56-character rules.
             If vars.Ancho < 56 Then vars.Ancho = 56

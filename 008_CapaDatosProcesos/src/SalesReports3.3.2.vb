@@ -11,7 +11,7 @@ Partial Public Class SalesReports3
     Public Class TotalsReport
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteListing(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)
 
             Dim HayQueNumerar As Boolean = False
             ' The flag is read from ParametroSQL, and CBool throws on a value it can't convert.
@@ -25,7 +25,7 @@ Partial Public Class SalesReports3
             Dim ConceptoFormateado As String
 
             ' Imprime los datos de la empresa en la cabecera
-            DatosImpresion.Ancho = Convert.ToInt32(Configuracion.ZonaImpresionActiva.Ancho_Caracteres)
+            DatosImpresion.Ancho = Convert.ToInt32(Configuracion.Impresora.Ancho_Caracteres)
             ' Col2 is Ancho minus 22. Below 22 it would be negative and PadRight or Substring
             ' would throw. With the minimum of 56 it is at least 34.
             If DatosImpresion.Ancho < 56 Then

@@ -9,7 +9,7 @@ Partial Public Class SalesReports3
     Public Class InvitationsByEmployee
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteListingBody(ByVal work As CapaUtil.zClsListado.VarTrabajo, ByVal settings As PrintSettings, ByVal printer As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal work As CapaUtil.zClsListado.VarTrabajo, ByVal settings As PrintSettings, ByVal printer As CapaUtil.zClsImpresionGeneral)
 
             Dim row As CapaDatosProcesos.DsInformes.GeneralRow
             Dim text1 As String
@@ -24,7 +24,7 @@ Partial Public Class SalesReports3
                 mustNumber = True
             End If
 
-            work.Ancho = Convert.ToInt32(settings.aiju.Ancho_Caracteres)
+            work.Ancho = Convert.ToInt32(settings.Impresora.Ancho_Caracteres)
             ' Below 33 characters descWidth would be negative and PadRight would throw
             ' ArgumentOutOfRangeException.
             If work.Ancho < 56 Then

@@ -189,7 +189,7 @@ Partial Public Class SalesReports3
         ''' Prints the same content as plain text. For each terminal it prints a header, the
         ''' invoiced notes, the pending notes and that terminal's tax summary from tablaIva.
         ''' </summary>
-        Protected Overrides Sub WriteReport(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal PrinterInfo As PrintSettings, ByVal Zimpresora As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal PrinterInfo As PrintSettings, ByVal Zimpresora As zClsImpresionGeneral)
             Dim FechaUltimaVenta As Date
             Dim D1 As DsInformesDos.DtAlbaranesRow
 

@@ -13,7 +13,7 @@ Partial Public Class SalesReports3
         ''' customer one line per document with its total, paid and pending amounts, a subtotal
         ''' block at each change of customer, and a grand total block.
         ''' </summary>
-        Protected Overrides Sub WriteClientReport(ByVal pVar As zClsListado.VarTrabajo, ByVal pConfig As PrintSettings, ByVal pImpreso As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal pVar As zClsListado.VarTrabajo, ByVal pConfig As PrintSettings, ByVal pImpreso As CapaUtil.zClsImpresionGeneral)
             Dim varCodigoCliente As Decimal = 0 'Codigo_Cliente que estamos procesando en ese momento, al hacer la rotura por cada cliente
             Dim Drow As DsInformesDos.DtAlbaranesNuevoRow
 
@@ -44,7 +44,7 @@ Partial Public Class SalesReports3
                 lbolHayQueNumerar = True
             End If
 
-            pVar.Ancho = CInt(pConfig.Printer.Ancho_Caracteres)
+            pVar.Ancho = CInt(pConfig.Impresora.Ancho_Caracteres)
             ' Narrower printers are still laid out at 56 columns. The detail line alone takes 53
             ' (18+1+10+1+7+1+7+1+7).
             If pVar.Ancho < 56 Then

@@ -380,7 +380,7 @@ Partial Public Class SalesReports3
         ''' Prints the heading, one line per department code and the grand totals, with column
         ''' widths that assume Ancho of at least 56.
         ''' </summary>
-        Protected Overrides Sub WritePrintOutput(ByVal Var As zClsListado.VarTrabajo,
+        Protected Overrides Sub ImprimirListado(ByVal Var As zClsListado.VarTrabajo,
                                     ByVal Cfg As PrintSettings,
                                     ByVal kzPrinter As zClsImpresionGeneral)
             Dim cad As String
@@ -402,7 +402,7 @@ Partial Public Class SalesReports3
                 hayQueNumerar = True
             End If
 
-            Var.Ancho = Cfg.Formato.Ancho_Caracteres
+            Var.Ancho = Cfg.Impresora.Ancho_Caracteres
             ' At the 56-character minimum the description column is 35 wide (56 - 21). The 21 is
             ' the two numeric columns of 9 and 10 plus two separating spaces, so every department
             ' line fills exactly Ancho.

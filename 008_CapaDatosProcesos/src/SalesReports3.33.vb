@@ -12,7 +12,7 @@ Partial Public Class SalesReports3
         ''' document, then a totals row. Row and header layouts must change together, or the columns
         ''' stop lining up.
         ''' </summary>
-        Protected Overrides Sub WriteDocumentListing(ByVal VariablesTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Impresora As PrintSettings, ByVal Impresion As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VariablesTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Impresora As PrintSettings, ByVal Impresion As CapaUtil.zClsImpresionGeneral)
             Dim dr As DsDocumentos.Documentos_CabeceraRow
 
             Dim Linea As String
@@ -34,7 +34,7 @@ Partial Public Class SalesReports3
                 HayQueNumerar = True
             End If
 
-            VariablesTrabajo.Ancho = Convert.ToInt32(Impresora.aiju.Ancho_Caracteres)
+            VariablesTrabajo.Ancho = Convert.ToInt32(Impresora.Impresora.Ancho_Caracteres)
             ' Each row is 50 characters wide: an 18-character document number plus four
             ' 7-character amounts, each preceded by a space. Narrower printer widths are raised to
             ' 56 so rows and rules fit.

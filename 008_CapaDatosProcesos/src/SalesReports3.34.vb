@@ -13,7 +13,7 @@ Partial Public Class SalesReports3
   Partial Public Class DocumentLinesDataLoader
 
     Inherits ParameterListing
-    Protected Overrides Sub PrintDetailReport(ByVal trabajo As zClsListado.VarTrabajo,
+    Protected Overrides Sub ImprimirListado(ByVal trabajo As zClsListado.VarTrabajo,
                                                  ByVal configuracion As PrintSettings,
                                                  ByVal impresion As zClsImpresionGeneral)
 

@@ -6,7 +6,7 @@ Partial Public Class SalesReports3
     Public Class MarginReport
         Inherits ParameterListing
 
-        Protected Overrides Sub PrintReportBody(vt As CapaUtil.zClsListado.VarTrabajo, config As PrintSettings, impresion As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(vt As CapaUtil.zClsListado.VarTrabajo, config As PrintSettings, impresion As CapaUtil.zClsImpresionGeneral)
             Dim linea As String
             Dim rowD As GeneralRow
             Dim TipoArqueo As Integer = 0
@@ -15,7 +15,7 @@ Partial Public Class SalesReports3
                 NumeraArqueos = True
             End If
 
-            vt.Ancho = config.aiju.Ancho_Caracteres
+            vt.Ancho = config.Impresora.Ancho_Caracteres
             ' The floor of 56 keeps the description column at 29 characters or more, so Substring
             ' below never gets a negative length.
             If vt.Ancho < 56 Then vt.Ancho = 56

@@ -14,7 +14,7 @@ Partial Public Class SalesReports3
     Public Class TerminalSalesPrinter
         Inherits ParameterListing
 
-        Protected Overrides Sub PrintHeaderAndDetail(ByVal varP As zClsListado.VarTrabajo, ByVal cursor As PrintSettings, ByVal iRep As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal varP As zClsListado.VarTrabajo, ByVal cursor As PrintSettings, ByVal iRep As zClsImpresionGeneral)
             Dim rwd As DsInformes.DeparPlusRow
 
             Dim linea, a_imprimir, sCantidad, sImpte As String

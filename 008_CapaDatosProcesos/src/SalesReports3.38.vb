@@ -15,7 +15,7 @@ Public Class SalesReports3
     Partial Public Class SalesReportDataLoader
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteListingHeader(ByVal Trabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal ImpGral As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Trabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal ImpGral As CapaUtil.zClsImpresionGeneral)
             Dim seg As CapaDatosProcesos.DsInformes.DeparPlusRow
 
             Dim Linea As String
@@ -32,7 +32,7 @@ Public Class SalesReports3
 
             ' Widths below 56 are raised to 56, so the description column set below is never
             ' narrower than 33.
-            Trabajo.Ancho = Convert.ToInt32(Config.aiju.Ancho_Caracteres)
+            Trabajo.Ancho = Convert.ToInt32(Config.Impresora.Ancho_Caracteres)
             If Trabajo.Ancho < 56 Then
                 Trabajo.Ancho = 56
             End If

@@ -7,7 +7,7 @@ Partial Class SalesReports3
     Partial Class DailyTicketsReport
         Inherits ParameterListing
 
-        Protected Overrides Sub PrintListing(ByVal Vt As zClsListado.VarTrabajo, ByVal Impresion As PrintSettings, ByVal I As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Vt As zClsListado.VarTrabajo, ByVal Impresion As PrintSettings, ByVal I As zClsImpresionGeneral)
 
 
             Dim R As DsInformes.GeneralRow

@@ -15,7 +15,7 @@ Partial Public Class SalesReports3
         ''' <summary>
         ''' Terminals are printed in the order they first appear in TablaDocumentos.
         ''' </summary>
-        Protected Overrides Sub WriteTerminalListing(ByVal Vt As zClsListado.VarTrabajo, ByVal Lst As PrintSettings, ByVal Img As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Vt As zClsListado.VarTrabajo, ByVal Lst As PrintSettings, ByVal Img As zClsImpresionGeneral)
 
             Dim Dt As DsInformesPuente.DtDocCabe1Row
             Dim Margen As String

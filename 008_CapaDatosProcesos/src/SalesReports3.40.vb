@@ -16,7 +16,7 @@ Partial Public Class SalesReports3
         ''' Writes the company header, filters and numbering, then one block per row of azgq with
         ''' per-type amounts, and finally overall totals per type and a grand total.
         ''' </summary>
-        Protected Overrides Sub PrintSummary(trabajo As zClsListado.VarTrabajo, config As PrintSettings, impresora As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(trabajo As zClsListado.VarTrabajo, config As PrintSettings, impresora As zClsImpresionGeneral)
             Dim fila As DsInformes.GeneralRow
             Dim datosEscribir As String
             Dim sDato As String
@@ -34,7 +34,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("HayQueNumerarDos") Then HayNumDos = True
             If ParametroSQL("ConAlbaranes") Then HayAlbaranes = True
 
-            trabajo.Ancho = config.aiju.Ancho_Caracteres
+            trabajo.Ancho = config.Impresora.Ancho_Caracteres
             ' Width never drops below 56 characters, the minimum used for the separator line and
             ' centred header text.
             If trabajo.Ancho < 56 Then trabajo.Ancho = 56

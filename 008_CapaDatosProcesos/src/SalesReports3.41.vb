@@ -11,7 +11,7 @@ Partial Public Class SalesReports3
     Partial Public Class CashBoxReport
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteListing(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)
             Dim TextoDatoEnImpresora As String
             Dim TextoSubCajas As String
             Dim TextoSaldo As String
@@ -25,7 +25,7 @@ Partial Public Class SalesReports3
             Dim NumeroTerminal As Integer = 0
 
             ' Imprime los datos de la empresa en la cabecera
-            DatosImpresion.Ancho = Convert.ToInt32(Configuracion.ZonaImpresionActiva.Ancho_Caracteres)
+            DatosImpresion.Ancho = Convert.ToInt32(Configuracion.Impresora.Ancho_Caracteres)
             ' Rows below use fixed widths that add up to 56: 39+1+16 for sub-boxes, 5+1+33+1+16
             ' for payment forms and 37+1+18 for the final total. A narrower setting is raised to
             ' 56 so each of these lines fits on one row.

@@ -358,7 +358,7 @@ Partial Public Class SalesReports3
                 HayQueNumerar = True
             End If
 
-            vt.Ancho = Impresora.Configuracion.Ancho_Caracteres
+            vt.Ancho = Impresora.Impresora.Ancho_Caracteres
 
             ' The numeric columns take a fixed 26 characters and the description gets the rest.
             ' The 56 minimum keeps the description at 30 or more. Example: a 40-column printer is

@@ -8,7 +8,7 @@ Partial Public Class SalesReports3
         ''' Prints the header and chosen filters, then one block per terminal. Each block has a
         ''' heading, one line per row and subtotals for that terminal.
         ''' </summary>
-        Protected Overrides Sub WriteListing(ByVal Vt As CapaUtil.zClsListado.VarTrabajo,
+        Protected Overrides Sub ImprimirListado(ByVal Vt As CapaUtil.zClsListado.VarTrabajo,
                                              ByVal VtImpresora As PrintSettings,
                                              ByVal Ipg As CapaUtil.zClsImpresionGeneral)
 
@@ -23,7 +23,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("HayQueNumerar") Then Numerar = True
 
             '2.- Inicializa Ancho..
-            Vt.Ancho = Convert.ToInt32(VtImpresora.TipoImpresora.Ancho_Caracteres)
+            Vt.Ancho = Convert.ToInt32(VtImpresora.Impresora.Ancho_Caracteres)
             ' 56 is the minimum width, so the description column below never drops under 32
             ' characters.
             If Vt.Ancho < 56 Then Vt.Ancho = 56

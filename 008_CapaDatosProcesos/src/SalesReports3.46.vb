@@ -20,7 +20,7 @@ Public Class SalesReports3
         ''' Sets vartra.Ancho and vartra.Ralla before writing anything, because every later line is
         ''' centred or ruled to that width.
         ''' </summary>
-        Protected Overrides Sub PrintCashLines(vartra As VarTrabajo, cabinfo As PrintSettings, cli_imp As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(vartra As VarTrabajo, cabinfo As PrintSettings, cli_imp As CapaUtil.zClsImpresionGeneral)
             Dim DL As DsCaja.Caja_LineasRow
             Dim DF As DsInformes.FpRow
             Dim texto, texto2, texto3 As String
@@ -36,7 +36,7 @@ Public Class SalesReports3
             If ParametroSQL("HayQueNumerarDos") Then
                 EsNum2 = True
             End If
-            vartra.Ancho = Convert.ToInt32(cabinfo.ConfigImpresora.Ancho_Caracteres)
+            vartra.Ancho = Convert.ToInt32(cabinfo.Impresora.Ancho_Caracteres)
             ' The 56-column floor keeps the fixed-width columns below from overflowing. The
             ' narrow-ticket check must come after it, because it deliberately goes below the floor
             ' to 40.
@@ -240,7 +240,7 @@ Public Class SalesReports3
         ''' Prints the header, then one line per transfer with a subtotal each time the date
         ''' changes.
         ''' </summary>
-        Protected Overrides Sub PrintTransferHistory(vartra As VarTrabajo, cabinfo As PrintSettings, cli_imp As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(vartra As VarTrabajo, cabinfo As PrintSettings, cli_imp As CapaUtil.zClsImpresionGeneral)
             Dim DL As DsHistoricoTraspasosMesas.HistoricoTraspasosMesasRow
             Dim texto, texto2, sEmpleado, sDescrip, sImporte, sTipo, sEnviada, sComprobante, sMesa, sMesaDestino As String
             Dim numpri As Integer = 0
@@ -249,7 +249,7 @@ Public Class SalesReports3
             If ParametroSQL("HayQueNumerar") Then
                 EsNum1 = True
             End If
-            vartra.Ancho = Convert.ToInt32(cabinfo.ConfigImpresora.Ancho_Caracteres)
+            vartra.Ancho = Convert.ToInt32(cabinfo.Impresora.Ancho_Caracteres)
             If vartra.Ancho < 56 Then vartra.Ancho = 56
             vartra.Ralla = New String("-"c, vartra.Ancho)
             'Cabecera.

@@ -9,7 +9,7 @@ Partial Public Class SalesReports3
 		''' <summary>
 		''' Imprimir el Informe de en un arhivo de texto o Directamente en la Impresora
 		''' </summary>
-		Protected Overrides Sub PrintTransferHistory(ByVal Linea As CapaUtil.zClsListado.VarTrabajo, ByVal DatosImpresora As PrintSettings, ByVal Impresion As CapaUtil.zClsImpresionGeneral)
+		Protected Overrides Sub ImprimirListado(ByVal Linea As CapaUtil.zClsListado.VarTrabajo, ByVal DatosImpresora As PrintSettings, ByVal Impresion As CapaUtil.zClsImpresionGeneral)
 			Dim Registro As CapaDatos.DsHistoricoTraspasosMesas.HistoricoTraspasosMesasRow
 			Dim Texto As String, Tex1 As String, Tex2 As String, Tex3 As String, Tex4 As String, Tex5 As String, Tex6 As String, Tex7 As String, Tex8 As String, Tex9 As String
 			Dim Ias As Integer = 0

@@ -18,7 +18,7 @@ Partial Public Class SalesReports3
         ''' Writes, in order: the header, the grouped rows, the grand totals and the closing lines.
         ''' Every line is written through impresion.
         ''' </summary>
-        Protected Overrides Sub WriteReportBody(ByVal vt As VarTrabajo, ByVal config As PrintSettings, ByVal impresion As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal vt As VarTrabajo, ByVal config As PrintSettings, ByVal impresion As zClsImpresionGeneral)
 
             Dim moRow As DsInformes.GeneralRow
             Dim sString1, sString2, sString3 As String
@@ -28,7 +28,7 @@ Partial Public Class SalesReports3
             Dim bNumerarTickets As Boolean = False
             If ParametroSQL("HayQueNumerar") = True Then bNumerarTickets = True
 
-            vt.Ancho = config.aiju.Ancho_Caracteres
+            vt.Ancho = config.Impresora.Ancho_Caracteres
             ' Width is never below 56 characters. This guarantees the first column keeps at least
             ' 38 characters.
             If vt.Ancho < 56 Then vt.Ancho = 56

@@ -160,7 +160,7 @@ Partial Public Class SalesReports3
             EnlazarListado(Me.azip)
         End Sub
 
-        Protected Overrides Sub PrintReport(ByVal DatosImp As zClsListado.VarTrabajo, ByVal Ticket As PrintSettings, ByVal Impresion As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal DatosImp As zClsListado.VarTrabajo, ByVal Ticket As PrintSettings, ByVal Impresion As zClsImpresionGeneral)
             Dim dr As DeparPlusRow
             Dim TextoImp As String
             Dim TotalComens As String
@@ -176,7 +176,7 @@ Partial Public Class SalesReports3
             HayQueNumerar = ParametroSQL("HayQueNumerar")
             NumeroTer = 0
 
-            DatosImp.Ancho = Ticket.aiju.Ancho_Caracteres
+            DatosImp.Ancho = Ticket.Impresora.Ancho_Caracteres
             ' Tickets are never narrower than 56 characters, even if the printer reports fewer, so
             ' the separator lines are at least that long.
             If DatosImp.Ancho < 56 Then DatosImp.Ancho = 56

@@ -10,7 +10,7 @@ Partial Public Class SalesReports3
     Class DepartmentListingWriter
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteReportContent(ByVal VTrabajo As CapaUtil.zClsListado.VarTrabajo,
+        Protected Overrides Sub ImprimirListado(ByVal VTrabajo As CapaUtil.zClsListado.VarTrabajo,
                                             ByVal JuegoCaracteres As PrintSettings,
                                             ByVal clsImpresionGeneral As CapaUtil.zClsImpresionGeneral)
             Dim StrLineaTexto As String

@@ -13,7 +13,7 @@ Partial Public Class SalesReports3
         ''' Prints the void listing as plain text. It has an optional company header, the filter
         ''' parameters, then one block per day with a subtotal, and a legend of type codes.
         ''' </summary>
-        Protected Overrides Sub PrintCancellationReport(ByVal VTrab As VarTrabajo, ByVal DcConfig As PrintSettings, ByVal Impress As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VTrab As VarTrabajo, ByVal DcConfig As PrintSettings, ByVal Impress As zClsImpresionGeneral)
             Dim Fila As DsAnulacionesAuxiliares.Anulaciones_AuxiliaresRow
             Dim Nombre As String, FechaReal As String
             Dim Terminal As String
@@ -24,7 +24,7 @@ Partial Public Class SalesReports3
                 HayQueNumerar = True
             End If
 
-            VTrab.Ancho = Convert.ToInt32(DcConfig.Datos.Ancho_Caracteres)
+            VTrab.Ancho = Convert.ToInt32(DcConfig.Impresora.Ancho_Caracteres)
 
             ' 56 is the floor, so the description column never drops below 25 characters.
             If VTrab.Ancho < 56 Then VTrab.Ancho = 56

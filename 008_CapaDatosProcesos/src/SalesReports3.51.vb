@@ -15,7 +15,7 @@ Partial Public Class SalesReports3
         ''' <summary>
         ''' Width comes from the printer, with a minimum of 56 characters.
         ''' </summary>
-        Protected Overrides Sub PrintReport(ByVal Variables As VarTrabajo,
+        Protected Overrides Sub ImprimirListado(ByVal Variables As VarTrabajo,
                                             ByVal infProc As PrintSettings,
                                             ByVal imp As zClsImpresionGeneral)
 

@@ -356,7 +356,7 @@ Partial Public Class SalesReports3
         ''' Writes the listing as fixed-width text from GeneralTable and IvaTable, so both must
         ''' already be filled by GenerarDatos.
         ''' </summary>
-        Protected Overrides Sub PrintListing(ByVal Tv As CapaUtil.zClsListado.VarTrabajo, ByVal aImpresora As PrintSettings,
+        Protected Overrides Sub ImprimirListado(ByVal Tv As CapaUtil.zClsListado.VarTrabajo, ByVal aImpresora As PrintSettings,
                                              ByVal impresion As CapaUtil.zClsImpresionGeneral)
             'Aqui Preparamos el listado de impresion general
 
@@ -368,7 +368,7 @@ Partial Public Class SalesReports3
             Dim breq As Boolean = False
             If CBool(Me.ParametroSQL("HayQueNumerar")) Then breq = True
 
-            Tv.Ancho = Convert.ToInt32(aImpresora.PrinterConfig.Ancho_Caracteres)
+            Tv.Ancho = Convert.ToInt32(aImpresora.Impresora.Ancho_Caracteres)
             ' Width has a floor of 40 columns so the fixed-width fields and centred lines still
             ' fit.
             If Tv.Ancho < 40 Then Tv.Ancho = 40

@@ -9,7 +9,7 @@ Partial Public Class SalesReports3
         ''' terminal. Each document is followed by the document it credits and by the credit issued
         ''' against it, when either exists.
         ''' </summary>
-        Protected Overrides Sub WriteListingBody(ByVal Trabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Configuracion As PrintSettings, ByVal Impresora As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Trabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Configuracion As PrintSettings, ByVal Impresora As CapaUtil.zClsImpresionGeneral)
             Dim Fila As CapaDatos.DsDocumentos.Documentos_CabeceraRow
             Dim Cadena1 As String
             Dim Cadena2 As String

@@ -6,7 +6,7 @@ Partial Public Class SalesReports3
     Public Class TerminalInvoiceListing
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteInvoiceListing(pVar As zClsListado.VarTrabajo,
+        Protected Overrides Sub ImprimirListado(pVar As zClsListado.VarTrabajo,
                                                     pGlobal As PrintSettings,
                                                     pImp As zClsImpresionGeneral)
             Dim sLinea As String

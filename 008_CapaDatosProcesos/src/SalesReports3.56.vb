@@ -328,7 +328,7 @@ Partial Public Class SalesReports3
         ''' line per document, totals, the tax-rate summary and the payment summary, then a closing
         ''' line.
         ''' </summary>
-        Protected Overrides Sub WriteReportBody(ByVal vt As zClsListado.VarTrabajo,
+        Protected Overrides Sub ImprimirListado(ByVal vt As zClsListado.VarTrabajo,
                                                 ByVal Impresora As PrintSettings,
                                                 ByVal Imp As zClsImpresionGeneral)
 
@@ -365,7 +365,7 @@ Partial Public Class SalesReports3
                 Num_Imp = True
             End If
 
-            vt.Ancho = CType(Impresora.aiju.Ancho_Caracteres, Integer)
+            vt.Ancho = CType(Impresora.Impresora.Ancho_Caracteres, Integer)
 
             ' A printer reporting fewer than 56 characters is still laid out at 56.
             If vt.Ancho < 56 Then

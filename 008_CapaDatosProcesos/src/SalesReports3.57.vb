@@ -193,7 +193,7 @@ Partial Public Class SalesReports3
             ' Fin de generar datos
         End Sub
 
-        Protected Overrides Sub WriteReportBody(Z As CapaUtil.zClsListado.VarTrabajo, Cfg As PrintSettings, Imp As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(Z As CapaUtil.zClsListado.VarTrabajo, Cfg As PrintSettings, Imp As zClsImpresionGeneral)
             Dim FechaCabe1 As Date
             Dim Fila As CapaDatosProcesos.DsInformesPuente.DtDocCabe1Row
             Dim FilaIva As CapaDatosProcesos.DsInformes.IvaRow
@@ -209,7 +209,7 @@ Partial Public Class SalesReports3
                 PintarN = True
             End If
 
-            Z.Ancho = Convert.ToInt32(Cfg.aiju.Ancho_Caracteres)
+            Z.Ancho = Convert.ToInt32(Cfg.Impresora.Ancho_Caracteres)
             ' The width never drops below 56 characters, whatever the print settings say. The rule
             ' lines use the same width.
             If Z.Ancho < 56 Then Z.Ancho = 56

@@ -290,7 +290,7 @@ Partial Public Class SalesReports3
         Inherits ParameterListing
 
 #Disable Warning BC42105 ' Devolver un valor no tiene sentido en una subrutina
-        Protected Overrides Sub WriteHeader(VarT As zClsListado.VarTrabajo, decimalConfig As PrintSettings, ImpresionGeneral As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(VarT As zClsListado.VarTrabajo, decimalConfig As PrintSettings, ImpresionGeneral As zClsImpresionGeneral)
 
             Dim Dr As DsInformes.DeparPlusRow
 
@@ -308,7 +308,7 @@ Partial Public Class SalesReports3
                 HayQueNumerar = True
             End If
 
-            VarT.Ancho = Convert.ToInt32(decimalConfig.Preferencias.Ancho_Caracteres)
+            VarT.Ancho = Convert.ToInt32(decimalConfig.Impresora.Ancho_Caracteres)
 
             'Es por si viene en las preferencias una longitud inferior a 56 para que no falle
             If VarT.Ancho < 56 Then

@@ -8,7 +8,7 @@ Partial Public Class SalesReports3
         ''' Writes the header, then rows grouped by department with quantity, amount and a second
         ''' amount, then per-group subtotals and grand totals.
         ''' </summary>
-        Protected Overrides Sub WriteListing(ByVal trabajo As zClsListado.VarTrabajo, ByVal config As PrintSettings, ByVal impresion As zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal trabajo As zClsListado.VarTrabajo, ByVal config As PrintSettings, ByVal impresion As zClsImpresionGeneral)
 
             Dim fila As CapaDatosProcesos.DsInformes.GeneralRow
             Dim numero As Integer = 0
@@ -18,7 +18,7 @@ Partial Public Class SalesReports3
 
             If Me.ParametroSQL("HayQueNumerar") = True Then hayQueNumerar = True
 
-            trabajo.Ancho = Convert.ToInt32(config.aiju.Ancho_Caracteres)
+            trabajo.Ancho = Convert.ToInt32(config.Impresora.Ancho_Caracteres)
             ' The rows below take exactly Ancho characters: a first column of Ancho - 27
             ' characters, then three 8-character numbers each preceded by a space. A minimum of 56
             ' keeps that first column at 29 characters or more.

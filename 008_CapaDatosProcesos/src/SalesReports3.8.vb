@@ -6,7 +6,7 @@ Partial Public Class SalesReports3
     Public Class DepartmentPlusReport
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteListing(v As CapaUtil.zClsListado.VarTrabajo, cntr As PrintSettings, ini As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(v As CapaUtil.zClsListado.VarTrabajo, cntr As PrintSettings, ini As CapaUtil.zClsImpresionGeneral)
             Dim ventasRow As CapaDatosProcesos.DsInformes.GeneralRow
 
             Dim imp As String
@@ -26,7 +26,7 @@ Partial Public Class SalesReports3
                 Numera = True
             End If
 
-            v.Ancho = Convert.ToInt32(cntr.aiju.Ancho_Caracteres)
+            v.Ancho = Convert.ToInt32(cntr.Impresora.Ancho_Caracteres)
             ' The width is never below 56, so the fixed 18 characters of numeric columns leave
             ' room for the description.
             If v.Ancho < 56 Then v.Ancho = 56

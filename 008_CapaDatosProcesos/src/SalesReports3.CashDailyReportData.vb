@@ -13,7 +13,7 @@ Partial Public Class SalesReports3
         ''' An empty azfu prints only the company header and the closing line. A terminal that
         ''' appears only in azfv is never listed.
         ''' </summary>
-        Protected Overrides Sub WriteTerminalSummary(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
             ' Control de rupturas
             Dim FechaRot As Date
             Dim TerminalRot As Decimal
@@ -44,7 +44,7 @@ Partial Public Class SalesReports3
             End If
 
             ' Establecer el ancho de salida.
-            VarTrabajo.Ancho = Convert.ToInt32(Herramientas.aiju.Ancho_Caracteres)
+            VarTrabajo.Ancho = Convert.ToInt32(Herramientas.Impresora.Ancho_Caracteres)
             ' Esto deberia salirse por pantalla como maximo.
             If VarTrabajo.Ancho < 56 Then VarTrabajo.Ancho = 56
             ' Every rule line matches the output width. That width is at least 56, so the

@@ -10,7 +10,7 @@ Partial Public Class SalesReports3
     Public Class DocumentSummaryReport2
         Inherits ParameterListing
 
-        Protected Overrides Sub WriteDocumentDetail(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
             Dim Cadena As String
             ' FechaUltima is not reset between terminals. A terminal's first date header is
             ' skipped when it equals the last date printed for the previous terminal.
@@ -37,7 +37,7 @@ Partial Public Class SalesReports3
 
 
             ' Establecer el ancho de salida.
-            VarTrabajo.Ancho = Convert.ToInt32(Herramientas.aiju.Ancho_Caracteres)
+            VarTrabajo.Ancho = Convert.ToInt32(Herramientas.Impresora.Ancho_Caracteres)
             ' Esto deberia salirse por pantalla como maximo.
             If VarTrabajo.Ancho < 56 Then VarTrabajo.Ancho = 56
             VarTrabajo.Ralla = New String("-", VarTrabajo.Ancho)

@@ -258,7 +258,7 @@ Partial Public Class SalesReports3
         ''' Prints the report as text lines xvar.Ancho characters wide: the company block, the
         ''' parameters, one block per employee with a subtotal, then the grand totals.
         ''' </summary>
-        Protected Overrides Sub PrintReportBody(xvar As CapaUtil.zClsListado.VarTrabajo, xparam As PrintSettings, ByVal xImp As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(xvar As CapaUtil.zClsListado.VarTrabajo, xparam As PrintSettings, ByVal xImp As CapaUtil.zClsImpresionGeneral)
             Dim RowD As DsInformes.GeneralRow
             Dim d1, d2, d3, d4, d5 As String
             Dim Terminal As Integer = 0
@@ -268,7 +268,7 @@ Partial Public Class SalesReports3
                 RepetirNumero = True
             End If
 
-            xvar.Ancho = Convert.ToInt32(xparam.aiju.Ancho_Caracteres)
+            xvar.Ancho = Convert.ToInt32(xparam.Impresora.Ancho_Caracteres)
             ' The fixed columns take 36 characters (widths 9, 8, 8 and 7 plus four spaces), so a
             ' width of 56 leaves at least 20 for the description: 20+1+9+1+8+1+8+1+7 = 56.
             If xvar.Ancho < 56 Then

@@ -4,7 +4,7 @@ Partial Public Class SalesReports3
     Partial Public Class ListingDataLoader
         Inherits ParameterListing
 
-        Protected Overrides Sub PrintListingBody(ByVal Vt As CapaUtil.zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal Imp As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal Vt As CapaUtil.zClsListado.VarTrabajo, ByVal Config As PrintSettings, ByVal Imp As CapaUtil.zClsImpresionGeneral)
 
             Dim Linea As String
             Dim FechaAnterior As Date

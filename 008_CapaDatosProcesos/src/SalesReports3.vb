@@ -182,7 +182,7 @@ Partial Public Class SalesReports3
 			EnlazarSublistado("FormasDePago", DsImpuestosAcumuladosFp)
 		End Sub
 
-		Protected Overrides Sub PrintListing(VarTrabajo As zClsListado.VarTrabajo, ImpresoraLayout As PrintSettings, Imp As zClsImpresionGeneral)
+		Protected Overrides Sub ImprimirListado(VarTrabajo As zClsListado.VarTrabajo, ImpresoraLayout As PrintSettings, Imp As zClsImpresionGeneral)
 
 			Dim FilaCabecera As DsInformesPuente.DtDocCabeRow
 

@@ -15,7 +15,7 @@ Partial Public Class SalesReports3
         ''' Every line is built to exactly .Ancho characters, so the column widths below must add up
         ''' to it.
         ''' </summary>
-        Protected Overrides Sub PrintReportBody(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal pKls As PrintSettings, impresion As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal pKls As PrintSettings, impresion As CapaUtil.zClsImpresionGeneral)
 
             Dim iY As CapaDatosProcesos.DsInformes.GeneralRow
             Dim iCad1 As String
@@ -36,7 +36,7 @@ Partial Public Class SalesReports3
 
             With VarTrabajo
 
-                .Ancho = pKls.aiju.Ancho_Caracteres
+                .Ancho = pKls.Impresora.Ancho_Caracteres
                 ' The fixed columns take 44 characters, so 56 is the smallest width that still
                 ' leaves a concept column (56 - 44 = 12).
                 If .Ancho < 56 Then .Ancho = 56

@@ -470,7 +470,7 @@ Partial Public Class SalesReports3
         ''' Writes the report as text lines in this order: company header, selection parameters,
         ''' daily lines, totals, then the VAT breakdown.
         ''' </summary>
-        Protected Overrides Sub PrintReport(varT As CapaUtil.zClsListado.VarTrabajo, DatosImp As PrintSettings, ImpGral As CapaUtil.zClsImpresionGeneral)
+        Protected Overrides Sub ImprimirListado(varT As CapaUtil.zClsListado.VarTrabajo, DatosImp As PrintSettings, ImpGral As CapaUtil.zClsImpresionGeneral)
 
             'VARIABLES LOCALES
 
@@ -487,7 +487,7 @@ Partial Public Class SalesReports3
             If CBool(ParametroSQL("HayQueNumerar")) Then HayQueNumerar = True
 
 
-            varT.Ancho = Convert.ToInt32(DatosImp.DatosImpresora.Ancho_Caracteres)
+            varT.Ancho = Convert.ToInt32(DatosImp.Impresora.Ancho_Caracteres)
             ' Widths below 56 characters are raised to 56. The rule line and the centred texts use
             ' this width.
             If varT.Ancho < 56 Then varT.Ancho = 56

@@ -304,7 +304,7 @@ Inherits ParameterListing
     ''' Prints the rows left in azes by GenerarDatos. Only the row layout and column widths are tied
     ''' to Ancho; the header and total lines use their own widths.
     ''' </summary>
-    Protected Overrides Sub PrintReport(TLin As zClsListado.VarTrabajo,
+    Protected Overrides Sub ImprimirListado(TLin As zClsListado.VarTrabajo,
                                         PrImp As PrintSettings,
                                         ImpresionG As zClsImpresionGeneral)
 
@@ -322,7 +322,7 @@ Inherits ParameterListing
         If ParametroSQL("HayQueNumerar") Then SeNumera = True
 
         '-------------------
-        TLin.Ancho = CInt(PrImp.aiju.Ancho_Caracteres)
+        TLin.Ancho = CInt(PrImp.Impresora.Ancho_Caracteres)
         ' The fixed columns take 27 characters: 5 + 1 + 9 + 1 + 10 plus the separator before the
         ' description. The description gets Ancho - 27. At the 56-character minimum it gets 29,
         ' and a row is 5+1+29+1+9+1+10 = 56.
