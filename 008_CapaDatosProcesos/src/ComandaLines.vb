@@ -10,4 +10,8 @@ Public Class ComandaLines : Implements System.IDisposable
   End Structure
 
   Private _disposed As Boolean
+
+  Public Sub Dispose() Implements System.IDisposable.Dispose
+    _disposed = True
+  End Sub
 End Class

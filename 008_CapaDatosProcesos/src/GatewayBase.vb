@@ -25,4 +25,9 @@ Partial Public MustInherit Class GatewayBase
 	''' </summary>
 	Protected MustOverride Sub SetCardReaderEnabled(enabled As Boolean)
 
+
+	Public Overridable Sub Dispose() Implements IDisposable.Dispose
+		_disposedValue = True
+	End Sub
+
 End Class

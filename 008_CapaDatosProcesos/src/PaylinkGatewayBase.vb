@@ -67,4 +67,9 @@ Partial Public MustInherit Class PaylinkGatewayBase
 
     End Enum
 
+
+    Public Overridable Sub Dispose() Implements IDisposable.Dispose
+        _disposedValue = True
+    End Sub
+
 End Class

@@ -180,4 +180,16 @@ Public Partial Class PaymentGatewayManager
         NoDefinida = 100
     End Enum
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If Not disposedValue Then
+            If gateways IsNot Nothing Then
+                For Each gateway As PaylinkGatewayBase In gateways
+                    gateway.Dispose()
+                Next
+            End If
+            disposedValue = True
+        End If
+    End Sub
+
 End Class

@@ -7,7 +7,7 @@ Partial Public Class SalesReports
     ''' with each profile's terminals in a subreport.
     ''' </summary>
     Public Class ArticleProfileReport
-        Inherits SalesReports.ListingReportBase
+        Inherits SalesReports3.ListingReportBase
 
         ''' <summary>
         ''' Fills the main listing with article-profile rows that have extra portion data, and the
