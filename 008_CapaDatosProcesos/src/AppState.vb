@@ -18,7 +18,7 @@ Public Class AppState
     'Datos de los Parámetros Generales
     Private Shared generalParamsRow As CapaDatos.DsParamGenerales.ParamGeneralesRow
 
-    Public Shared StorageAccess As ctu
+    Public Shared StorageAccess As Object
 
     Public Shared IsOnline As Boolean
 

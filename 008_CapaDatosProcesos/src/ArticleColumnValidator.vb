@@ -495,7 +495,7 @@ Partial Public Class ArticleColumnValidator
         If bAux AndAlso ArticleRow.Tipo_Oferta_Activa > 0 Then
             ' FechaMinima marks an unset date. The order is checked only when both dates are set.
             ' An offer that ends on its start date passes.
-            If ArticleRow.Fecha_Inicial_Oferta <> SqlHelper.FechaMinima() AndAlso ArticleRow.Fecha_Final_Oferta <> SqlHelper.FechaMinima() AndAlso _
+            If ArticleRow.Fecha_Inicial_Oferta <> zSQL.FechaMinima() AndAlso ArticleRow.Fecha_Final_Oferta <> zSQL.FechaMinima() AndAlso _
                 ArticleRow.Fecha_Final_Oferta < ArticleRow.Fecha_Inicial_Oferta Then ActivaError("")
         End If
 

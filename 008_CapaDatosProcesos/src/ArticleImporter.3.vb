@@ -417,8 +417,8 @@ Partial Public Class ArticleImporter
 
         perfil.Activar_Coste_Manual_En_Ventas = False
         perfil.Coste_Manual = 0
-        perfil.Fecha_Inicial_Oferta = SqlHelper.FechaMinima()
-        perfil.Fecha_Final_Oferta = SqlHelper.FechaMinima()
+        perfil.Fecha_Inicial_Oferta = zSQL.FechaMinima()
+        perfil.Fecha_Final_Oferta = zSQL.FechaMinima()
         perfil.Tipo_Oferta_Activa = 0
         perfil.Oferta1_Precio = 0
         perfil.Oferta1_Dto = 0

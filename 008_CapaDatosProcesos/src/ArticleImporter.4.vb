@@ -163,7 +163,7 @@ Partial Public Class ArticleImporter
                 terminal.MainRow.Texto_Display_Cortesia_Linea2 = ""
                 terminal.MainRow.Texto_Display_Linea_Final1 = ""
                 terminal.MainRow.Texto_Display_Linea_Final2 = ""
-                terminal.MainRow.Tiempo_Display_Mensaje_Cortesia = SqlHelper.FechaMinima()
+                terminal.MainRow.Tiempo_Display_Mensaje_Cortesia = CapaUtil.zSQL.FechaMinima()
                 terminal.MainRow.Activar_Fondo_Espera = Pp.CampoLogico(24)
                 terminal.MainRow.Fondo_Espera_Salon_Imagen = Pp.CampoDecimal(21, 0)
                 terminal.MainRow.Fondo_Espera_Tiempo_Activacion = Pp.CampoMMSS(22)
@@ -181,7 +181,7 @@ Partial Public Class ArticleImporter
                 End Try
 
                 terminal.MainRow.Fondo_Espera_Ruta_Imagen = rutaImagen
-                terminal.MainRow.Tiempo_Bloqueo_Automatico = SqlHelper.FechaMinima()
+                terminal.MainRow.Tiempo_Bloqueo_Automatico = CapaUtil.zSQL.FechaMinima()
                 terminal.MainRow.Password_Bloqueo = "0000"
                 terminal.MainRow.Activar_Segunda_Pantalla = False
                 terminal.MainRow.Codigo_Segunda_Pantalla = 0
@@ -323,7 +323,7 @@ Partial Public Class ArticleImporter
                 terminal.MainRow.Impresora_DocumentosGestion = 0
                 terminal.MainRow.BorrarDisplayDespuesDeTicket = False
                 terminal.MainRow.Opcion_AnularApuntesCaja = 1
-                terminal.MainRow.Vending_HoraCierreAutomatico = SqlHelper.FechaMinima()
+                terminal.MainRow.Vending_HoraCierreAutomatico = CapaUtil.zSQL.FechaMinima()
                 terminal.MainRow.Vending_TipoCierre = 0
                 terminal.MainRow.Esperar_Avisos_Jalsavelnda = False
                 terminal.MainRow.Diseno_Avisos_Cocina = ""

@@ -421,7 +421,7 @@ Partial Public Class ArticleImporter2
                             cliente.Grava.Numero_Ultimo_Consumo = 0
                             cliente.Grava.Terminal_Ultimo_Consumo = 0
                             cliente.Grava.Serie_Ultimo_Consumo = ""
-                            cliente.Grava.Fecha_Ultimo_Consumo = SqlHelper.FechaMinima()
+                            cliente.Grava.Fecha_Ultimo_Consumo = zSQL.FechaMinima()
                             cliente.Grava.Importe_Ultimo_Consumo = 0
                             cliente.Grava.Total_Ventas_Mes = 0
                             cliente.Grava.Numero_Ventas_Mes = 0
@@ -491,7 +491,7 @@ Partial Public Class ArticleImporter2
                             cliente.Grava.Numero_Ultimo_Consumo = 0
                             cliente.Grava.Serie_Ultimo_Consumo = ""
                             cliente.Grava.Terminal_Ultimo_Consumo = 0
-                            cliente.Grava.Fecha_Ultimo_Consumo = SqlHelper.FechaMinima()
+                            cliente.Grava.Fecha_Ultimo_Consumo = zSQL.FechaMinima()
                             cliente.Grava.Importe_Ultimo_Consumo = 0
                             cliente.Grava.Total_Ventas_Mes = 0
                             cliente.Grava.Numero_Ventas_Mes = 0

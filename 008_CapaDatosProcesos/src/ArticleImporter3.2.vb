@@ -108,7 +108,7 @@ Partial Public Class ArticleImporter3
             ' The source flag has the opposite meaning, so it is negated.
             kt.CurrentRow.Albaranes_No_Valorados = Not d.CampoLogico(34)
             ' Fields with no source column are set explicitly to "", 0, False or
-            ' SqlHelper.FechaMinima. A newly mapped source column should replace its constant
+            ' zSQL.FechaMinima. A newly mapped source column should replace its constant
             ' here.
             kt.CurrentRow.SEPA_BIC = ""
             kt.CurrentRow.SEPA_Codigo_Mandato = ""
@@ -116,7 +116,7 @@ Partial Public Class ArticleImporter3
             kt.CurrentRow.SEPA_Comunicar_Ref_Mandato = False
             kt.CurrentRow.SEPA_Cta_Corriente_Anterior = ""
             kt.CurrentRow.SEPA_Estado_Recibos = 0
-            kt.CurrentRow.SEPA_Fecha_Mandato = SqlHelper.FechaMinima
+            kt.CurrentRow.SEPA_Fecha_Mandato = zSQL.FechaMinima
             kt.CurrentRow.SEPA_IBAM_Anterior = ""
             kt.CurrentRow.SEPA_Notificar_cambio_Banco = False
             kt.CurrentRow.SEPA_Notificar_Cambio_Cuenta = False
@@ -125,7 +125,7 @@ Partial Public Class ArticleImporter3
             kt.CurrentRow.Facturar_Desde_Tpv_Que_Hacer = d.CampoDecimal(84, 0)
             kt.CurrentRow.Terminal_Facturar = d.CampoCodigo(85, 0)
             kt.CurrentRow.Pedir_Cobro_Facturar_Tpv = d.CampoLogico(86)
-            kt.CurrentRow.Fecha_Alta = SqlHelper.FechaMinima
+            kt.CurrentRow.Fecha_Alta = zSQL.FechaMinima
             kt.CurrentRow.Direccion2 = ""
             kt.CurrentRow.Telefono2 = ""
             kt.CurrentRow.Fax = ""
@@ -157,22 +157,22 @@ Partial Public Class ArticleImporter3
             kt.CurrentRow.Zona = d.CampoCodigo(15, 0)
             kt.CurrentRow.Bloquear_Ventas = False
             kt.CurrentRow.Motivo_Bloqueo = ""
-            kt.CurrentRow.Fecha_Inicio_Bloqueo = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Final_Bloqueo = SqlHelper.FechaMinima
+            kt.CurrentRow.Fecha_Inicio_Bloqueo = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Final_Bloqueo = zSQL.FechaMinima
             kt.CurrentRow.Una_Fra_Por_Albaran = False
             kt.CurrentRow.Minimo_A_Facturar = 0
-            kt.CurrentRow.Fecha_Inicio_Vacaciones1 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Inicio_Vacaciones2 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Inicio_Vacaciones3 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Inicio_Vacaciones4 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Final_Vacaciones1 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Final_Vacaciones2 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Final_Vacaciones3 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Final_Vacaciones4 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Vto_Vacaciones1 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Vto_Vacaciones2 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Vto_Vacaciones3 = SqlHelper.FechaMinima
-            kt.CurrentRow.Fecha_Vto_Vacaciones4 = SqlHelper.FechaMinima
+            kt.CurrentRow.Fecha_Inicio_Vacaciones1 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Inicio_Vacaciones2 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Inicio_Vacaciones3 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Inicio_Vacaciones4 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Final_Vacaciones1 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Final_Vacaciones2 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Final_Vacaciones3 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Final_Vacaciones4 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Vto_Vacaciones1 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Vto_Vacaciones2 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Vto_Vacaciones3 = zSQL.FechaMinima
+            kt.CurrentRow.Fecha_Vto_Vacaciones4 = zSQL.FechaMinima
             kt.CurrentRow.Dias_Vto_Vacaciones1 = 0
             kt.CurrentRow.Dias_Vto_Vacaciones2 = 0
             kt.CurrentRow.Dias_Vto_Vacaciones3 = 0
@@ -281,7 +281,7 @@ Partial Public Class ArticleImporter3
             kt.CurrentRow.Avisar_Credito_Superado = False
             kt.CurrentRow.No_Pend_Si_Credito_Superado = False
             kt.CurrentRow.Puntos_Fusion = 0
-            kt.CurrentRow.Fecha_Fusion = SqlHelper.FechaMinima
+            kt.CurrentRow.Fecha_Fusion = zSQL.FechaMinima
             kt.CurrentRow.Codigo_Calle_SDO = 0
             kt.CurrentRow.Numero_SDO = ""
             kt.CurrentRow.Codigo_Calle_Envio_SDO = 0
@@ -300,7 +300,7 @@ Partial Public Class ArticleImporter3
             kt.CurrentRow.Numero_Ultimo_Consumo_SDO = 0
             kt.CurrentRow.Terminal_Ultimo_Consumo_SDO = 0
             kt.CurrentRow.Serie_Ultimo_Consumo_SDO = ""
-            kt.CurrentRow.Fecha_Ultimo_Consumo_SDO = SqlHelper.FechaMinima
+            kt.CurrentRow.Fecha_Ultimo_Consumo_SDO = zSQL.FechaMinima
             kt.CurrentRow.Importe_Ultimo_Consumo_SDO = 0
             kt.CurrentRow.Total_Ventas_Mes_SDO = 0
             kt.CurrentRow.Numero_Ventas_Mes_SDO = 0
@@ -310,7 +310,7 @@ Partial Public Class ArticleImporter3
             kt.CurrentRow.Anyo_Ventas_SDO = 0
             kt.CurrentRow.Total_Ventas_SDO = 0
             kt.CurrentRow.Numero_Ventas_SDO = 0
-            kt.CurrentRow.Fecha_CaducidadTarjeta = SqlHelper.FechaMinima
+            kt.CurrentRow.Fecha_CaducidadTarjeta = zSQL.FechaMinima
             kt.CurrentRow.BloquearCargaTarjetaPrepago_EnVending = False
             kt.CurrentRow.SubTarjeta_Activa = 0
             kt.CurrentRow.Cliente_Inactivo = False

@@ -368,9 +368,9 @@ Partial Public Class ArticleImporter3
         MiArticulo.Articulo.Cuenta_PGC_Ventas = ""
         MiArticulo.Articulo.NO_VenderComoInvitacion = False
 
-        ' FechaUltimaModificacion gets the minimum date from SqlHelper, not the time of the
+        ' FechaUltimaModificacion gets the minimum date from zSQL, not the time of the
         ' import.
-        MiArticulo.Articulo.FechaUltimaModificacion = SqlHelper.FechaMinima()
+        MiArticulo.Articulo.FechaUltimaModificacion = zSQL.FechaMinima()
 
 
         'Precios pactados
@@ -395,7 +395,7 @@ Partial Public Class ArticleImporter3
           Row_PrecPact.Uds_Regaladas = Datarow_PrecPact.CampoDecimal(6)
           Row_PrecPact.Intervalo_Uds_Regaladas = Datarow_PrecPact.CampoDecimal(7)
           Row_PrecPact.Fecha_Inicial = Datarow_PrecPact.CampoFecha(8)
-          Row_PrecPact.Fecha_Final = Datarow_PrecPact.CampoFecha(9, SqlHelper.FechaMaxima)
+          Row_PrecPact.Fecha_Final = Datarow_PrecPact.CampoFecha(9, zSQL.FechaMaxima)
 
           ' A rejected row is logged and left out, and the article is still saved without it.
           ' Contador has already been advanced by then, so the next accepted row leaves a gap in
@@ -642,8 +642,8 @@ Partial Public Class ArticleImporter3
         MiArticulo.Articulo.PLU_Descontar_Proporcion_9 = 0
         MiArticulo.Articulo.Activar_Coste_Manual_En_Ventas = False
         MiArticulo.Articulo.Coste_Manual = 0
-        MiArticulo.Articulo.Fecha_Inicial_Oferta = SqlHelper.FechaMinima()
-        MiArticulo.Articulo.Fecha_Final_Oferta = SqlHelper.FechaMinima()
+        MiArticulo.Articulo.Fecha_Inicial_Oferta = zSQL.FechaMinima()
+        MiArticulo.Articulo.Fecha_Final_Oferta = zSQL.FechaMinima()
         MiArticulo.Articulo.Tipo_Oferta_Activa = 0
         MiArticulo.Articulo.Oferta1_Precio = 0
         MiArticulo.Articulo.Oferta1_Dto = 0
@@ -684,7 +684,7 @@ Partial Public Class ArticleImporter3
         MiArticulo.Articulo.CodigoAsocFastFood = 0
         MiArticulo.Articulo.CodigoAsocSugerencias = 0
         MiArticulo.Articulo.Descripcion_Combinado = Origen.CampoString(42)
-        MiArticulo.Articulo.UltimaFechaUPC = SqlHelper.FechaMinima()
+        MiArticulo.Articulo.UltimaFechaUPC = zSQL.FechaMinima()
         MiArticulo.Articulo.Codigo_Maxipantalla_Asoc_Combinado = Origen.CampoCodigo(132)
         MiArticulo.Articulo.SDO_Por_Cada_Unidad = 0
         MiArticulo.Articulo.SDO_Aplicar_x_Unidades = 0
@@ -1096,7 +1096,7 @@ Partial Public Class ArticleImporter3
         MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_4 = False
         MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_5 = False
 
-        MiArticulo.Articulo.FechaUltimaModificacion = SqlHelper.FechaMinima()
+        MiArticulo.Articulo.FechaUltimaModificacion = zSQL.FechaMinima()
         MiArticulo.Articulo.ActivarComentAuto = Origen.CampoLogico(223)
         MiArticulo.Articulo.Precio_Modificable = Origen.CampoLogico(134)
         MiArticulo.Articulo.Articulo_Inactivo = False
@@ -1120,7 +1120,7 @@ Partial Public Class ArticleImporter3
           Row_PrecPact.Uds_Regaladas = Datarow_PrecPact.CampoDecimal(6)
           Row_PrecPact.Intervalo_Uds_Regaladas = Datarow_PrecPact.CampoDecimal(7)
           Row_PrecPact.Fecha_Inicial = Datarow_PrecPact.CampoFecha(8)
-          Row_PrecPact.Fecha_Final = Datarow_PrecPact.CampoFecha(9, SqlHelper.FechaMaxima)
+          Row_PrecPact.Fecha_Final = Datarow_PrecPact.CampoFecha(9, zSQL.FechaMaxima)
 
           If Row_PrecPact.HasErrors Then
             WriteLog("Revisar Líneas de Precios pactados del artículo " & Origen.CampoCodigo(1), 1)
@@ -1346,8 +1346,8 @@ Partial Public Class ArticleImporter3
         MiArticulo.Articulo.PLU_Descontar_Proporcion_9 = 0
         MiArticulo.Articulo.Activar_Coste_Manual_En_Ventas = False
         MiArticulo.Articulo.Coste_Manual = 0
-        MiArticulo.Articulo.Fecha_Inicial_Oferta = SqlHelper.FechaMinima()
-        MiArticulo.Articulo.Fecha_Final_Oferta = SqlHelper.FechaMinima()
+        MiArticulo.Articulo.Fecha_Inicial_Oferta = zSQL.FechaMinima()
+        MiArticulo.Articulo.Fecha_Final_Oferta = zSQL.FechaMinima()
         MiArticulo.Articulo.Tipo_Oferta_Activa = 0
         MiArticulo.Articulo.Oferta1_Precio = 0
         MiArticulo.Articulo.Oferta1_Dto = 0

@@ -364,7 +364,7 @@ Partial Public Class ArticleImporter3
         perfil.Descripcion_Cocina = fats.CampoString(3)
         perfil.Descripcion_Graf_Lin_3 = ""
         ' Every remaining column below gets an explicit zero, empty string or
-        ' SqlHelper.FechaMinima, so an imported profile starts with no offers and no manual cost.
+        ' zSQL.FechaMinima, so an imported profile starts with no offers and no manual cost.
         perfil.PLU_Descontar_Proporcion_2 = 0
         perfil.PLU_Descontar_Proporcion_3 = 0
         perfil.PLU_Descontar_Proporcion_4 = 0
@@ -383,8 +383,8 @@ Partial Public Class ArticleImporter3
         perfil.SDO_Desc_Texto_Oferta = ""
         perfil.Activar_Coste_Manual_En_Ventas = False
         perfil.Coste_Manual = 0
-        perfil.Fecha_Inicial_Oferta = SqlHelper.FechaMinima
-        perfil.Fecha_Final_Oferta = SqlHelper.FechaMinima
+        perfil.Fecha_Inicial_Oferta = zSQL.FechaMinima
+        perfil.Fecha_Final_Oferta = zSQL.FechaMinima
         perfil.Tipo_Oferta_Activa = 0
         perfil.Oferta1_Precio = 0
         perfil.Oferta1_Dto = 0

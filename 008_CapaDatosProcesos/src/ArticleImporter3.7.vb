@@ -447,7 +447,7 @@ Partial Public Class ArticleImporter3
                 terminal.akaw.BorrarDisplayDespuesDeTicket = False
                 terminal.akaw.Opcion_AnularApuntesCaja = 1
                 terminal.akaw.Vending_TipoCierre = 0
-                terminal.akaw.Vending_HoraCierreAutomatico = SqlHelper.FechaMinima()
+                terminal.akaw.Vending_HoraCierreAutomatico = zSQL.FechaMinima()
                 terminal.akaw.Diseno_Encargos = "ENCMAT040.DIS"
                 terminal.akaw.Esperar_Avisos_Jalsavelnda = False
                 terminal.akaw.Diseno_Avisos_Cocina = ""

@@ -491,7 +491,7 @@ Siguiente:
             ocClienteSDO.agok.Terminal_Ultimo_Consumo = 0
             ocClienteSDO.agok.Serie_Ultimo_Consumo = ""
             ' The minimum date marks a client with no recorded consumption.
-            ocClienteSDO.agok.Fecha_Ultimo_Consumo = CapaUtil.SqlHelper.FechaMinima()
+            ocClienteSDO.agok.Fecha_Ultimo_Consumo = CapaUtil.zSQL.FechaMinima()
             ocClienteSDO.agok.E_Mail = ""
             ocClienteSDO.agok.Enviar_Documentacion_Email = False
             ocClienteSDO.agok.TipoDocumento_Cliente = 1

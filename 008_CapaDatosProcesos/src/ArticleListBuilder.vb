@@ -126,8 +126,8 @@ Partial Public Class ArticleListBuilder
           Dim lActivacion As CapaDatos.DsActivacion_RebajasTyC.Activacion_RebajasTyCRow = CType(lRebajas.Rows(0), CapaDatos.DsActivacion_RebajasTyC.Activacion_RebajasTyCRow)
           If lActivacion.Activar_Rebajas >= 2 AndAlso lActivacion.Activar_Rebajas <= 4 Then
             ' Both dates are compared in UTC. The minimum date counts as no limit.
-            If Date.Now.ToUniversalTime() <= lActivacion.Fecha_Limite_Rebajas.ToUniversalTime() OrElse lActivacion.Fecha_Limite_Rebajas = SqlHelper.FechaMinima() Then
-              Dim lTemporadaEnRebajas As Boolean = lRebajasLineas.Select(String.Format("{0} = {1}", lRebajasLineas.Codigo_TemporadaColumn.ColumnName, SqlHelper.Cadena(lArticulo.SeasonID))).Length > 0
+            If Date.Now.ToUniversalTime() <= lActivacion.Fecha_Limite_Rebajas.ToUniversalTime() OrElse lActivacion.Fecha_Limite_Rebajas = zSQL.FechaMinima() Then
+              Dim lTemporadaEnRebajas As Boolean = lRebajasLineas.Select(String.Format("{0} = {1}", lRebajasLineas.Codigo_TemporadaColumn.ColumnName, zSQL.Cadena(lArticulo.SeasonID))).Length > 0
               If lActivacion.Todas_Las_Temporadas OrElse lTemporadaEnRebajas Then
                 lNivelRebaja = CInt(lActivacion.Activar_Rebajas - 1)
               End If

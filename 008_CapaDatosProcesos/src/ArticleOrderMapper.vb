@@ -958,7 +958,7 @@ Public Class ArticleOrderMapper
         ' A missing ExecutionTime is filled in on pdr itself, so the caller's order changes. The
         ' placeholder is the minimum date as text, and TryParse below reads it back with the same
         ' current culture.
-        If pdr.ExecutionTime Is Nothing Then pdr.ExecutionTime = CapaUtil.SqlHelper.FechaMinima.ToShortDateString
+        If pdr.ExecutionTime Is Nothing Then pdr.ExecutionTime = CapaUtil.zSQL.FechaMinima.ToShortDateString
         ' TotalBultos always starts at 0, a missing AlreadyInvoiced counts as not invoiced, and
         ' Comments Nothing becomes an empty string.
         Dim cd As New CapaDatosProcesos.InterfacesComanda.Comanda With
@@ -985,9 +985,9 @@ Public Class ArticleOrderMapper
                 }
 
         ' Text that does not parse falls back to the minimum date instead of rejecting the order.
-        If Not Date.TryParse(pdr.ExecutionTime, cd.HoraEjecucion) Then cd.HoraEjecucion = CapaUtil.SqlHelper.FechaMinima
-        ' This keeps HoraEjecucion from ever being earlier than CapaUtil.SqlHelper.FechaMinima.
-        If cd.HoraEjecucion < CapaUtil.SqlHelper.FechaMinima Then cd.HoraEjecucion = CapaUtil.SqlHelper.FechaMinima
+        If Not Date.TryParse(pdr.ExecutionTime, cd.HoraEjecucion) Then cd.HoraEjecucion = CapaUtil.zSQL.FechaMinima
+        ' This keeps HoraEjecucion from ever being earlier than CapaUtil.zSQL.FechaMinima.
+        If cd.HoraEjecucion < CapaUtil.zSQL.FechaMinima Then cd.HoraEjecucion = CapaUtil.zSQL.FechaMinima
         ' Text with an offset or a trailing Z is already local after parsing and stays unchanged
         ' here. This includes the "o" format that ToOrderFromSource writes. Text without an offset
         ' parses with unspecified kind and is treated as UTC, so it moves by the local offset.
@@ -998,7 +998,7 @@ Public Class ArticleOrderMapper
         cd.CodigoEnMarketplace = ""
         cd.CodigoMarket = 0
         cd.NombreMarket = ""
-        cd.HoraPreparacion = CapaUtil.SqlHelper.FechaMinima
+        cd.HoraPreparacion = CapaUtil.zSQL.FechaMinima
 
         ' After this block no customer text field is Nothing, because each missing value becomes
         ' an empty string. TaxType and CountryCode are copied as sent.

@@ -582,7 +582,7 @@ Partial Public Class ArticleSynchronizer
         If decAux <> 0 AndAlso Not lstIdUtil.Contains(decAux) Then lstIdUtil.Add(decAux)
 
         dtbPluDto = New DsArticulos.ArticulosDataTable
-        tadLeer.Fill(dtbPluDto, "Codigo, Articulo_Inactivo", "Articulos", SqlHelper.CadenaNumerosWhereIn(lstIdUtil.ToArray(), "Codigo"), "", True, True, "")
+        tadLeer.Fill(dtbPluDto, "Codigo, Articulo_Inactivo", "Articulos", zSQL.CadenaNumerosWhereIn(lstIdUtil.ToArray(), "Codigo"), "", True, True, "")
         ' Each non-zero PLU must exist, must not be inactive and must not be the article's own
         ' code. A missing PLU is not also tested for inactivity, but the self check runs either
         ' way.
@@ -1080,7 +1080,7 @@ Partial Public Class ArticleSynchronizer
         If decAux <> 0 AndAlso Not lstIdUtil.Contains(decAux) Then lstIdUtil.Add(decAux)
 
         dtbPluDto = New DsArticulos.ArticulosDataTable
-        tadLeer.Fill(dtbPluDto, "Codigo, Articulo_Inactivo", "Articulos", SqlHelper.CadenaNumerosWhereIn(lstIdUtil.ToArray(), "Codigo"), "", True, True, "")
+        tadLeer.Fill(dtbPluDto, "Codigo, Articulo_Inactivo", "Articulos", zSQL.CadenaNumerosWhereIn(lstIdUtil.ToArray(), "Codigo"), "", True, True, "")
         For I As Integer = 2 To 9
             If idUtil(I) <> 0 Then
                 If dtbPluDto.FindByCodigo(idUtil(I)) Is Nothing Then 'se trata de un plu que no existe

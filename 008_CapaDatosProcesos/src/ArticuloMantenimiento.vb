@@ -13,7 +13,7 @@ Partial Public Class ArticuloMantenimiento
 
         Tipo_Nuevo = ModoEdicion.Nuevo
 
-        Article.FechaUltimaModificacion = CapaUtil.SqlHelper.FechaMinima
+        Article.FechaUltimaModificacion = CapaUtil.zSQL.FechaMinima
         Article.Color_Fondo = 16777215
         Article.Color_Letra = 0
         Article.ArticuloModificado = True 'Marcardo con True significa que está actualizado las etiquetas de precio
@@ -27,7 +27,7 @@ Partial Public Class ArticuloMantenimiento
         ' Tipo_Escandallo starts at 1, a type ValidarCampoArticulo accepts together with
         ' coefficients.
         Article.Tipo_Escandallo = 1
-        Article.UltimaFechaUPC = CapaUtil.SqlHelper.FechaMinima
+        Article.UltimaFechaUPC = CapaUtil.zSQL.FechaMinima
 
         'Ponemos las cajas por defecto a 0 para que no le meta valores el usuario
         Article.Uds_Por_Caja = 0
@@ -341,8 +341,8 @@ Partial Public Class ArticuloMantenimiento
         If Not AppConfiguration.IsTpvEnabled() OrElse AppConfiguration.IsMobileManagementEnabled() Then
 
             ' FechaMinima as both start and end means ValidarOfertas skips the date comparison.
-            Article.Fecha_Inicial_Oferta = CapaUtil.SqlHelper.FechaMinima
-            Article.Fecha_Final_Oferta = CapaUtil.SqlHelper.FechaMinima
+            Article.Fecha_Inicial_Oferta = CapaUtil.zSQL.FechaMinima
+            Article.Fecha_Final_Oferta = CapaUtil.zSQL.FechaMinima
             Article.Tipo_Oferta_Activa = 0
             Article.Oferta1_Precio = 0
             Article.Oferta1_Dto = 0
@@ -635,7 +635,7 @@ Partial Public Class ArticuloMantenimiento
 
         ' Dates are compared only when both are set, meaning neither is FechaMinima. An end equal
         ' to the start is accepted.
-        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5762), New String() {"Tipo_Oferta_Activa", "Fecha_Inicial_Oferta", "Fecha_Final_Oferta"}) AndAlso Article.Tipo_Oferta_Activa > 0 AndAlso Article.Fecha_Inicial_Oferta <> CapaUtil.SqlHelper.FechaMinima AndAlso Article.Fecha_Final_Oferta <> CapaUtil.SqlHelper.FechaMinima AndAlso Article.Fecha_Final_Oferta < Article.Fecha_Inicial_Oferta Then
+        If PuedoValidar(pFila, pColumna, Traducs.Traducs.Traduc(5762), New String() {"Tipo_Oferta_Activa", "Fecha_Inicial_Oferta", "Fecha_Final_Oferta"}) AndAlso Article.Tipo_Oferta_Activa > 0 AndAlso Article.Fecha_Inicial_Oferta <> CapaUtil.zSQL.FechaMinima AndAlso Article.Fecha_Final_Oferta <> CapaUtil.zSQL.FechaMinima AndAlso Article.Fecha_Final_Oferta < Article.Fecha_Inicial_Oferta Then
             ActivaError("")
         End If
 

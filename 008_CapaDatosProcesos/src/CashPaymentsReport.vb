@@ -55,7 +55,7 @@ Partial Public Class SalesReports
             Dim dtCobrosEfectivo As New CapaDatosProcesos.DsInformesTres.DtCobrosEfectivoDataTable
             ' Takes payments dated within the period, excluding document type 3 and documents with
             ' no customer code.
-            Dim Cond As String = "(dbo.Documentos_Cabecera.Tipo <> 3) AND (dbo.Documentos_Cabecera.Codigo_Cliente > 0) AND " & SqlHelper.FechaEntre("dbo.Documentos_Pagos.Fecha_Pago", d_fi, d_ff)
+            Dim Cond As String = "(dbo.Documentos_Cabecera.Tipo <> 3) AND (dbo.Documentos_Cabecera.Codigo_Cliente > 0) AND " & CapaUtil.zSQL.FechaEntre("dbo.Documentos_Pagos.Fecha_Pago", d_fi, d_ff)
             Dim Tablas As String = "dbo.Documentos_Pagos INNER JOIN dbo.Documentos_Cabecera ON dbo.Documentos_Pagos.Serie = dbo.Documentos_Cabecera.Serie AND dbo.Documentos_Pagos.Numero = dbo.Documentos_Cabecera.Numero"
             Ta.Fill(dtCobrosEfectivo, Campos, Tablas, Cond)
 
@@ -123,7 +123,7 @@ Partial Public Class SalesReports
             Dim Num As Decimal = 0
             If AppConfiguration.IsInvoiceIxverentionEnabled() Then
                 ' Recorremos las facturas que tengan asociada la forma de pago
-                Cond = SqlHelper.FechaEntre("Fecha_Pago", d_fi, d_ff) & " AND (Pagado = 'True')"
+                Cond = CapaUtil.zSQL.FechaEntre("Fecha_Pago", d_fi, d_ff) & " AND (Pagado = 'True')"
                 Ta.Fill(dtFact_Vtos, "*", "FacturasVenta_Vto", Cond)
                 For Each rFV In dtFact_Vtos.Select
 

@@ -6,6 +6,6 @@ Public Class CheckoutState
     ''' </summary>
     Private _carrier As SessionCarrier
     Private _taxRule As TaxRule
-    Private _state As wt
+    Private _state As Object
 
 End Class

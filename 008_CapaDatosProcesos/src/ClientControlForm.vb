@@ -218,7 +218,7 @@ Partial Public Class ClientControlForm
         vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "Tipo_Cliente", TipoRes.Grid, 0, vRestr8)
         vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "Relaciones_Publicas", TipoRes.Grid, 0, vRestr9)
         vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "ClienteDePago_EnTicketsPendientes", TipoRes.Grid, 0, vRestr10)
-        vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "Fecha_Nacimiento", TipoRes.Grid, SqlHelper.FechaMinima, Nothing)
+        vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "Fecha_Nacimiento", TipoRes.Grid, zSQL.FechaMinima, Nothing)
         vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "Hombre_Mujer", TipoRes.Grid, 2, Nothing)
 
         vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "Codigo_Postal_Envio_SDO", TipoRes.Grid, Nothing, vRestr1)

@@ -90,7 +90,7 @@ Public Class SalesSummaryReport
 
         ' The first argument orders the six rows. CInt rounds the counts and throws
         ' OverflowException beyond the Int32 range.
-        dtInformes.AddFpRow(1, SqlHelper.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "MESAS COBRADAS", "", "", 0)
+        dtInformes.AddFpRow(1, zSQL.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "MESAS COBRADAS", "", "", 0)
 
         ' Each section is folded into the running totals before its counters are reset for the
         ' next section.
@@ -117,7 +117,7 @@ Public Class SalesSummaryReport
             Mesas = Mesas + 1
         Next
 
-        dtInformes.AddFpRow(2, SqlHelper.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "MESAS CON FACTURA ENTREGADA", "", "", 0)
+        dtInformes.AddFpRow(2, zSQL.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "MESAS CON FACTURA ENTREGADA", "", "", 0)
 
         TotalComensales = TotalComensales + Comensales
         TotalImporte = TotalImporte + Importe
@@ -140,7 +140,7 @@ Public Class SalesSummaryReport
             Mesas = Mesas + 1
         Next
 
-        dtInformes.AddFpRow(3, SqlHelper.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "MESAS PENDIENTES DE FACTURAR", "", "", 0)
+        dtInformes.AddFpRow(3, zSQL.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "MESAS PENDIENTES DE FACTURAR", "", "", 0)
 
         TotalComensales = TotalComensales + Comensales
         TotalImporte = TotalImporte + Importe
@@ -163,7 +163,7 @@ Public Class SalesSummaryReport
             Mesas = Mesas + 1
         Next
 
-        dtInformes.AddFpRow(4, SqlHelper.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "COMANDAS DE BARRA COBRADAS", "", "", 0)
+        dtInformes.AddFpRow(4, zSQL.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "COMANDAS DE BARRA COBRADAS", "", "", 0)
 
         TotalComensales = TotalComensales + Comensales
         TotalImporte = TotalImporte + Importe
@@ -187,7 +187,7 @@ Public Class SalesSummaryReport
             Mesas = Mesas + 1
         Next
 
-        dtInformes.AddFpRow(5, SqlHelper.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "COMANDAS BARRA PENDIENTES DE FACTURAR", "", "", 0)
+        dtInformes.AddFpRow(5, zSQL.FechaMinima, Importe, 0, 0, CInt(Comensales), CInt(Mesas), 0, "COMANDAS BARRA PENDIENTES DE FACTURAR", "", "", 0)
 
         TotalComensales = TotalComensales + Comensales
         TotalImporte = TotalImporte + Importe
@@ -195,7 +195,7 @@ Public Class SalesSummaryReport
 
         ' TOTAL is the sum of the five sections. For example, tables at 120.00 with 10 diners in 3
         ' rows plus bar at 15.00 with 0 diners in 2 rows give 135.00, 10 diners and 5 rows.
-        dtInformes.AddFpRow(6, SqlHelper.FechaMinima, TotalImporte, 0, 0, CInt(TotalComensales), CInt(TotalMesas), 0, "TOTAL", "", "", 0)
+        dtInformes.AddFpRow(6, zSQL.FechaMinima, TotalImporte, 0, 0, CInt(TotalComensales), CInt(TotalMesas), 0, "TOTAL", "", "", 0)
 
         ' The six summary rows are the whole data source of the report.
         EnlazarListado(dtInformes)

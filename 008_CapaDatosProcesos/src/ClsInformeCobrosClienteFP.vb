@@ -149,7 +149,7 @@ Partial Public Class DeliveryNoteListing
         Do
             If arrFormasDePago(contador) <> 0 Then
                 strDescFP = PaymentFormNames.FindPaymentMethod(arrFormasDePago(contador))
-                dtAlbaranesNuevoDos.AddFpRow(contador, SqlHelper.FechaMinima, arrFormasDePago(contador), arrImportesFormasDePago(contador), 0, 0, 0, 0, strDescFP, "", "", 0)
+                dtAlbaranesNuevoDos.AddFpRow(contador, zSQL.FechaMinima, arrFormasDePago(contador), arrImportesFormasDePago(contador), 0, 0, 0, 0, strDescFP, "", "", 0)
             End If
             contador += 1
         Loop Until contador > 99

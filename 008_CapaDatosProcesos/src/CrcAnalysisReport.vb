@@ -29,10 +29,10 @@ Partial Public Class CrcAnalysisReport
         Dim erroneas As Integer
         Dim totalManipulado As Decimal
         Dim totalNoManipulado As Decimal
-        ' Starts at SqlHelper.FechaMaxima and drops to the earliest date of any row, in any of the
+        ' Starts at zSQL.FechaMaxima and drops to the earliest date of any row, in any of the
         ' three tables, with a nonzero CRC. If no row has one, the start date keeps that initial
         ' value.
-        Dim fechaInicioCrc As DateTime = SqlHelper.FechaMaxima()
+        Dim fechaInicioCrc As DateTime = zSQL.FechaMaxima()
 
         'FECHA INICIO CÁLCULO CRC
         For Each documento As DsDocumentos.Documentos_CabeceraRow In documentos.Select()

@@ -311,7 +311,7 @@ Partial Public Class CustomerMaintenance
 
     ''' <summary>
     ''' Blank shipping fields are filled from the matching main-address fields, and then the
-    ''' sales-block and holiday date ranges are checked. The minimum date from SqlHelper is treated
+    ''' sales-block and holiday date ranges are checked. The minimum date from CapaUtil.zSQL is treated
     ''' throughout as not set.
     ''' </summary>
     Public Sub ValidateShippingAndHolidayDates(ByRef column As DataColumn, ByRef row As DataRow, ByRef value As Object, ByRef errorMessage As String)
@@ -390,7 +390,7 @@ Partial Public Class CustomerMaintenance
                 If CustomerRow.Fecha_Final_Bloqueo < CustomerRow.Fecha_Inicio_Bloqueo Then
                     ActivaError("")
                 End If
-                If CustomerRow.Fecha_Inicio_Bloqueo = CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Bloqueo = CapaUtil.SqlHelper.FechaMinima() Then
+                If CustomerRow.Fecha_Inicio_Bloqueo = CapaUtil.zSQL.FechaMinima() Or CustomerRow.Fecha_Final_Bloqueo = CapaUtil.zSQL.FechaMinima() Then
                     ActivaError("")
                 End If
             End If
@@ -401,82 +401,82 @@ Partial Public Class CustomerMaintenance
         ' real start. The second test catches an end given with no start. Equal start and end
         ' dates pass.
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6490), "Fecha_Inicio_Vacaciones1", "Fecha_Final_Vacaciones1") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() Then
+            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() Then
                 If CustomerRow.Fecha_Final_Vacaciones1 < CustomerRow.Fecha_Inicio_Vacaciones1 Then
                     ActivaError("")
                 End If
-                If CustomerRow.Fecha_Inicio_Vacaciones1 = CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() Then ActivaError("")
+                If CustomerRow.Fecha_Inicio_Vacaciones1 = CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() Then ActivaError("")
             End If
 
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6492), "Fecha_Inicio_Vacaciones2", "Fecha_Final_Vacaciones2") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() Then
+            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() Then
                 If CustomerRow.Fecha_Final_Vacaciones2 < CustomerRow.Fecha_Inicio_Vacaciones2 Then
                     ActivaError("")
                 End If
-                If CustomerRow.Fecha_Inicio_Vacaciones2 = CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() Then ActivaError("")
+                If CustomerRow.Fecha_Inicio_Vacaciones2 = CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() Then ActivaError("")
             End If
 
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6493), "Fecha_Inicio_Vacaciones3", "Fecha_Final_Vacaciones3") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() Then
+            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() Then
                 If CustomerRow.Fecha_Final_Vacaciones3 < CustomerRow.Fecha_Inicio_Vacaciones3 Then
                     ActivaError("")
                 End If
-                If CustomerRow.Fecha_Inicio_Vacaciones3 = CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() Then ActivaError("")
+                If CustomerRow.Fecha_Inicio_Vacaciones3 = CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() Then ActivaError("")
             End If
 
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6495), "Fecha_Inicio_Vacaciones4", "Fecha_Final_Vacaciones4") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() Then
+            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() Or CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() Then
                 If CustomerRow.Fecha_Final_Vacaciones4 < CustomerRow.Fecha_Inicio_Vacaciones4 Then ActivaError("")
-                If CustomerRow.Fecha_Inicio_Vacaciones4 = CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() Then ActivaError("")
+                If CustomerRow.Fecha_Inicio_Vacaciones4 = CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() Then ActivaError("")
             End If
         End If
 
         ' When a holiday period has both dates, its due date and its day count cannot both be
         ' given. If the period is incomplete, both may be set and this check does not apply.
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6496), "Fecha_Inicio_Vacaciones1", "Fecha_Final_Vacaciones1", "Fecha_Vto_Vacaciones1", "Dias_Vto_Vacaciones1") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones1 > 0 Then ActivaError("")
+            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones1 > 0 Then ActivaError("")
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6497), "Fecha_Inicio_Vacaciones2", "Fecha_Final_Vacaciones2", "Fecha_Vto_Vacaciones2", "Dias_Vto_Vacaciones2") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones2 > 0 Then ActivaError("")
+            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones2 > 0 Then ActivaError("")
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6498), "Fecha_Inicio_Vacaciones3", "Fecha_Final_Vacaciones3", "Fecha_Vto_Vacaciones3", "Dias_Vto_Vacaciones3") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones3 > 0 Then ActivaError("")
+            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones3 > 0 Then ActivaError("")
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6499), "Fecha_Inicio_Vacaciones4", "Fecha_Final_Vacaciones4", "Fecha_Vto_Vacaciones4", "Dias_Vto_Vacaciones4") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones4 > 0 Then ActivaError("")
+            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Dias_Vto_Vacaciones4 > 0 Then ActivaError("")
         End If
 
         ' The due date may fall on the last holiday day but not before it. The check runs only
         ' when start, end and due date are all set. All four periods report the same message.
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6500), "Fecha_Inicio_Vacaciones1", "Fecha_Final_Vacaciones1", "Fecha_Vto_Vacaciones1") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones1 <> CapaUtil.SqlHelper.FechaMinima() Then
+            If CustomerRow.Fecha_Inicio_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones1 <> CapaUtil.zSQL.FechaMinima() Then
                 If CustomerRow.Fecha_Vto_Vacaciones1 < CustomerRow.Fecha_Final_Vacaciones1 Then ActivaError("")
             End If
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6500), "Fecha_Inicio_Vacaciones2", "Fecha_Final_Vacaciones2", "Fecha_Vto_Vacaciones2") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones2 <> CapaUtil.SqlHelper.FechaMinima() Then
+            If CustomerRow.Fecha_Inicio_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones2 <> CapaUtil.zSQL.FechaMinima() Then
                 If CustomerRow.Fecha_Vto_Vacaciones2 < CustomerRow.Fecha_Final_Vacaciones2 Then ActivaError("")
             End If
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6500), "Fecha_Inicio_Vacaciones3", "Fecha_Final_Vacaciones3", "Fecha_Vto_Vacaciones3") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones3 <> CapaUtil.SqlHelper.FechaMinima() Then
+            If CustomerRow.Fecha_Inicio_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones3 <> CapaUtil.zSQL.FechaMinima() Then
                 If CustomerRow.Fecha_Vto_Vacaciones3 < CustomerRow.Fecha_Final_Vacaciones3 Then ActivaError("")
             End If
         End If
 
         If PuedoValidar(row, column, Traducs.Traducs.Traduc(6500), "Fecha_Inicio_Vacaciones4", "Fecha_Final_Vacaciones4", "Fecha_Vto_Vacaciones4") = True Then
-            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones4 <> CapaUtil.SqlHelper.FechaMinima() Then
+            If CustomerRow.Fecha_Inicio_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Final_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() And CustomerRow.Fecha_Vto_Vacaciones4 <> CapaUtil.zSQL.FechaMinima() Then
                 If CustomerRow.Fecha_Vto_Vacaciones4 < CustomerRow.Fecha_Final_Vacaciones4 Then ActivaError("")
             End If
         End If
@@ -500,7 +500,7 @@ Partial Public Class CustomerMaintenance
         CustomerRow.Facturar_Desde_Tpv_Que_Hacer = 3
         CustomerRow.Deshabilitar_Sin_Empleado = False
         CustomerRow.Descuento = 0
-        CustomerRow.Fecha_CaducidadTarjeta = CapaUtil.SqlHelper.FechaMinima()
+        CustomerRow.Fecha_CaducidadTarjeta = CapaUtil.zSQL.FechaMinima()
         CustomerRow.BloquearCargaTarjetaPrepago_EnVending = False
         CustomerRow.Terminal_Facturar = 0
         CustomerRow.Pedir_Cobro_Facturar_Tpv = False
@@ -542,21 +542,21 @@ Partial Public Class CustomerMaintenance
             CustomerRow.Inicio_Cta_IBAN = ""
             CustomerRow.Bloquear_Ventas = 0
             CustomerRow.Motivo_Bloqueo = ""
-            CustomerRow.Fecha_Inicio_Bloqueo = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Final_Bloqueo = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Inicio_Bloqueo = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Final_Bloqueo = CapaUtil.zSQL.FechaMinima()
             CustomerRow.Minimo_A_Facturar = 0
-            CustomerRow.Fecha_Inicio_Vacaciones1 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Inicio_Vacaciones2 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Inicio_Vacaciones3 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Inicio_Vacaciones4 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Final_Vacaciones1 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Final_Vacaciones2 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Final_Vacaciones3 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Final_Vacaciones4 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Vto_Vacaciones1 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Vto_Vacaciones2 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Vto_Vacaciones3 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Fecha_Vto_Vacaciones4 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Fecha_Inicio_Vacaciones1 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Inicio_Vacaciones2 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Inicio_Vacaciones3 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Inicio_Vacaciones4 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Final_Vacaciones1 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Final_Vacaciones2 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Final_Vacaciones3 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Final_Vacaciones4 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Vto_Vacaciones1 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Vto_Vacaciones2 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Vto_Vacaciones3 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Fecha_Vto_Vacaciones4 = CapaUtil.zSQL.FechaMinima()
             CustomerRow.Dias_Vto_Vacaciones1 = 0
             CustomerRow.Dias_Vto_Vacaciones2 = 0
             CustomerRow.Dias_Vto_Vacaciones3 = 0
@@ -577,9 +577,9 @@ Partial Public Class CustomerMaintenance
             CustomerRow.ClienteDePago_EnTicketsPendientes = 0
             CustomerRow.Ruta_Foto = ""
             CustomerRow.Hombre_Mujer = 0
-            CustomerRow.Recordatorio_Fecha1 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Recordatorio_Fecha2 = CapaUtil.SqlHelper.FechaMinima()
-            CustomerRow.Recordatorio_Fecha3 = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.Recordatorio_Fecha1 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Recordatorio_Fecha2 = CapaUtil.zSQL.FechaMinima()
+            CustomerRow.Recordatorio_Fecha3 = CapaUtil.zSQL.FechaMinima()
             CustomerRow.Recordatorio_Descripcion1 = ""
             CustomerRow.Recordatorio_Descripcion2 = ""
             CustomerRow.Recordatorio_Descripcion3 = ""
@@ -678,7 +678,7 @@ Partial Public Class CustomerMaintenance
             CustomerRow.SEPA_Comunicar_Ref_Mandato = False
             CustomerRow.SEPA_Cta_Corriente_Anterior = ""
             CustomerRow.SEPA_Estado_Recibos = 0
-            CustomerRow.SEPA_Fecha_Mandato = CapaUtil.SqlHelper.FechaMinima()
+            CustomerRow.SEPA_Fecha_Mandato = CapaUtil.zSQL.FechaMinima()
             CustomerRow.SEPA_IBAM_Anterior = ""
             CustomerRow.SEPA_Notificar_cambio_Banco = 0
             CustomerRow.SEPA_Notificar_Cambio_Cuenta = 0
@@ -722,7 +722,7 @@ Partial Public Class CustomerMaintenance
         CustomerRow.Numero_Ultimo_Consumo_SDO = 0
         CustomerRow.Terminal_Ultimo_Consumo_SDO = 0
         CustomerRow.Serie_Ultimo_Consumo_SDO = ""
-        CustomerRow.Fecha_Ultimo_Consumo_SDO = CapaUtil.SqlHelper.FechaMinima()
+        CustomerRow.Fecha_Ultimo_Consumo_SDO = CapaUtil.zSQL.FechaMinima()
         CustomerRow.Importe_Ultimo_Consumo_SDO = 0
         CustomerRow.Total_Ventas_Mes_SDO = 0
         CustomerRow.Numero_Ventas_Mes_SDO = 0
@@ -744,15 +744,15 @@ Partial Public Class CustomerMaintenance
             CustomerRow._Alias = ""
             CustomerRow.NoEnviar_Documentacion_Email = False
             ' In Visual Basic, FechaMinima without parentheses is the same call as FechaMinima().
-            CustomerRow.Fecha_Alta = CapaUtil.SqlHelper.FechaMinima
-            CustomerRow.Fecha_Nacimiento = CapaUtil.SqlHelper.FechaMinima
+            CustomerRow.Fecha_Alta = CapaUtil.zSQL.FechaMinima
+            CustomerRow.Fecha_Nacimiento = CapaUtil.zSQL.FechaMinima
             CustomerRow.Enviar_Email_Publicidad = 0
             CustomerRow.Tipo_Cliente = 0
             CustomerRow.Numero_Identificacion_Local_TarjetasPrepago = ""
             CustomerRow.Perfil_Plus = 0
             CustomerRow.Cliente_Inactivo = 0
             CustomerRow.Motivo_Cliente_Inactivo = ""
-            CustomerRow.Fecha_CaducidadTarjeta = CapaUtil.SqlHelper.FechaMinima
+            CustomerRow.Fecha_CaducidadTarjeta = CapaUtil.zSQL.FechaMinima
 
             CustomerRow.BloquearCargaTarjetaPrepago_EnVending = 0
 
@@ -770,7 +770,7 @@ Partial Public Class CustomerMaintenance
             CustomerRow.SEPA_Codigo_Pais = ""
             CustomerRow.SEPA_Notificar_cambio_Banco = 0
             CustomerRow.SEPA_Codigo_Mandato = ""
-            CustomerRow.SEPA_Fecha_Mandato = CapaUtil.SqlHelper.FechaMinima
+            CustomerRow.SEPA_Fecha_Mandato = CapaUtil.zSQL.FechaMinima
 
             CustomerRow.SEPA_Comunicar_Ref_Mandato = 0
 

@@ -130,7 +130,7 @@ Partial Public Class SalesReports3
                 If TipoDocumento > 0 Then
                     If ResumenDiario.Tipo <> TipoDocumento Then
                         IvasEncontrados = IvasEncontrados + 1
-                        AxfSqlDs.AxWhatsTicket(IvasEncontrados, SqlHelper.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
+                        AxfSqlDs.AxWhatsTicket(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
                                               TipoDocumento, 0, 0, 0, 0, "", "", Desc,
                                               "", "", "", "", "",
                                               "", "")
@@ -140,7 +140,7 @@ Partial Public Class SalesReports3
                             If vBaseImponible(I) <> 0 Then
                                 ' Numbers breakdown rows across all types and is never reset.
                                 IvasParaDesglosar = IvasParaDesglosar + 1
-                                AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, SqlHelper.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
+                                AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
                                                            TipoDocumento, 0, 0, ValorNo, "", "",
                                                            0)
                             End If
@@ -259,7 +259,7 @@ Partial Public Class SalesReports3
             ' were read, TipoDocumento is 0 and nothing is emitted.
             If TipoDocumento > 0 Then
                 IvasEncontrados = IvasEncontrados + 1
-                AxfSqlDs.AxWhatsTicket(IvasEncontrados, SqlHelper.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
+                AxfSqlDs.AxWhatsTicket(IvasEncontrados, zSQL.FechaMinima, TotalDocumento, NumeroDocumentos, 0, 0, 0, 0, 0, 0, 0, 0,
                                       TipoDocumento, 0, 0, 0, 0, "", "", Desc,
                                       "", "", "", "", "",
                                       "", "")
@@ -268,7 +268,7 @@ Partial Public Class SalesReports3
                 For I = 0 To 99
                     If vBaseImponible(I) <> 0 Then
                         IvasParaDesglosar = IvasParaDesglosar + 1
-                        AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, SqlHelper.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
+                        AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
                                                    TipoDocumento, 0, 0, ValorNo, "", "",
                                                    0)
                     End If
@@ -331,7 +331,7 @@ Partial Public Class SalesReports3
             TotalFP = 0
             For Each Documento In DtDocFP.Select()
                 ImporteTotalFp = 0
-                For Each ProxDoc In DtFormasPagoNuevo.Select("Serie = " & SqlHelper.Cadena(Documento.Serie) & " AND Numero = " & Documento.Numero)
+                For Each ProxDoc In DtFormasPagoNuevo.Select("Serie = " & zSQL.Cadena(Documento.Serie) & " AND Numero = " & Documento.Numero)
                     ' Stores the method code itself, so a nonzero entry marks the method as used
                     ' and later passes its code on.
                     CuantosFp(ProxDoc.Forma_Pago) = ProxDoc.Forma_Pago
@@ -356,7 +356,7 @@ Partial Public Class SalesReports3
                 If CuantosFp(Italicaos) > 0 Then
                     TotalFP += 1
                     VecDescFP(Italicaos) = PaymentFormNames.FindPaymentMethod(CuantosFp(Italicaos))
-                    AxfSqlDsFp.AxWhatsFp(TotalFP, SqlHelper.FechaMinima, CuantosFisicas(Italicaos), VecFP(Italicaos), CuantosFp(Italicaos), 0, 0, 0, VecDescFP(Italicaos), " ", " ", 0)
+                    AxfSqlDsFp.AxWhatsFp(TotalFP, zSQL.FechaMinima, CuantosFisicas(Italicaos), VecFP(Italicaos), CuantosFp(Italicaos), 0, 0, 0, VecDescFP(Italicaos), " ", " ", 0)
                 End If
                 Italicaos = Italicaos + 1
             Loop
@@ -366,7 +366,7 @@ Partial Public Class SalesReports3
             If VecFP(0) <> 0 Then
                 TotalFP += 1
                 VecDescFP(0) = "Pendiente de Cobro"
-                AxfSqlDsFp.AxWhatsFp(TotalFP, SqlHelper.FechaMinima, CuantosFisicas(0), VecFP(0), 999, 0, 0, 0, VecDescFP(0), " ", " ", 0)
+                AxfSqlDsFp.AxWhatsFp(TotalFP, zSQL.FechaMinima, CuantosFisicas(0), VecFP(0), 999, 0, 0, 0, VecDescFP(0), " ", " ", 0)
             End If
             For Italicaos = 1 To 99
                 CuantosFp(Italicaos) = 0

@@ -20,7 +20,7 @@ Partial Public Class SalesReports3
 
             ' The same driver range is applied again to the document header filter, so sales of
             ' drivers outside the range are never fetched.
-            filtroRepartidores = "Codigo >= " & SqlHelper.Numero(repartidorInicial) & " AND Codigo <= " & SqlHelper.Numero(repartidorFinal)
+            filtroRepartidores = "Codigo >= " & zSQL.Numero(repartidorInicial) & " AND Codigo <= " & zSQL.Numero(repartidorFinal)
             Ta.FillMasivo(repartidores, "*", "Repartidores", filtroRepartidores, "Codigo", False)
 
             Dim filtro As String = ""
@@ -28,9 +28,9 @@ Partial Public Class SalesReports3
             ' With any other option, filtro stays empty.
             If ParametroSQL("OpcionListar") = "'T'" Then
                 If ParametroSQL("Turno") = "'T'" Then
-                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND dbo.Documentos_Cabecera.Terminal >= " & ParametroSQL("TerminalInicial") & " AND dbo.Documentos_Cabecera.Terminal <= " & ParametroSQL("TerminalFinal") & " AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Repartidor >= " & SqlHelper.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & SqlHelper.Numero(repartidorFinal)
+                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND dbo.Documentos_Cabecera.Terminal >= " & ParametroSQL("TerminalInicial") & " AND dbo.Documentos_Cabecera.Terminal <= " & ParametroSQL("TerminalFinal") & " AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Repartidor >= " & zSQL.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & zSQL.Numero(repartidorFinal)
                 Else
-                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND dbo.Documentos_Cabecera.Terminal >= " & ParametroSQL("TerminalInicial") & " AND dbo.Documentos_Cabecera.Terminal <= " & ParametroSQL("TerminalFinal") & " AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Turno = " & ParametroSQL("Turno") & " AND dbo.Documentos_Cabecera.Repartidor >= " & SqlHelper.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & SqlHelper.Numero(repartidorFinal)
+                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND dbo.Documentos_Cabecera.Terminal >= " & ParametroSQL("TerminalInicial") & " AND dbo.Documentos_Cabecera.Terminal <= " & ParametroSQL("TerminalFinal") & " AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Turno = " & ParametroSQL("Turno") & " AND dbo.Documentos_Cabecera.Repartidor >= " & zSQL.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & zSQL.Numero(repartidorFinal)
                 End If
             End If
 
@@ -46,9 +46,9 @@ Partial Public Class SalesReports3
                     ' The terminal filter has no spaces of its own around it here, so it must
                     ' carry its own leading and trailing spaces. The fallback value on the line
                     ' above does.
-                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND" & filtroTerminales & "AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Repartidor >= " & SqlHelper.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & SqlHelper.Numero(repartidorFinal)
+                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND" & filtroTerminales & "AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Repartidor >= " & zSQL.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & zSQL.Numero(repartidorFinal)
                 Else
-                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND" & filtroTerminales & "AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Turno = " & ParametroSQL("Turno") & " AND dbo.Documentos_Cabecera.Repartidor >= " & SqlHelper.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & SqlHelper.Numero(repartidorFinal)
+                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND" & filtroTerminales & "AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Turno = " & ParametroSQL("Turno") & " AND dbo.Documentos_Cabecera.Repartidor >= " & zSQL.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & zSQL.Numero(repartidorFinal)
                 End If
             End If
 
@@ -60,9 +60,9 @@ Partial Public Class SalesReports3
                 ' the terminal list.
                 If filtroGrupos.Trim = "()" Then filtroGrupos = " (Documentos_Cabecera.Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
-                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND" & filtroGrupos & "AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Repartidor >= " & SqlHelper.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & SqlHelper.Numero(repartidorFinal)
+                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND" & filtroGrupos & "AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Repartidor >= " & zSQL.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & zSQL.Numero(repartidorFinal)
                 Else
-                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND" & filtroGrupos & "AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Turno = " & ParametroSQL("Turno") & " AND dbo.Documentos_Cabecera.Repartidor >= " & SqlHelper.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & SqlHelper.Numero(repartidorFinal)
+                    filtro = "dbo.Documentos_Cabecera.Tipo <> 4 AND" & filtroGrupos & "AND dbo.Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") & " AND dbo.Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal") & " AND dbo.Documentos_Cabecera.Turno = " & ParametroSQL("Turno") & " AND dbo.Documentos_Cabecera.Repartidor >= " & zSQL.Numero(repartidorInicial) & " AND dbo.Documentos_Cabecera.Repartidor <= " & zSQL.Numero(repartidorFinal)
                 End If
             End If
 
@@ -150,7 +150,7 @@ Partial Public Class SalesReports3
                             ' For example, a total of 250.00 at a rate of 4 gives a commission of
                             ' 10.00.
                             comision = (total * porcentaje) / 100
-                            CommissionResultTable2.axgx(j, SqlHelper.FechaMinima, plus(j), total, porcentaje, comision, 0, 0, 0, 0, 0, 0, Convert.ToInt32(repartidor.Codigo), 0, 0, 0, 0, descripciones(j), repartidor.Nombre)
+                            CommissionResultTable2.axgx(j, zSQL.FechaMinima, plus(j), total, porcentaje, comision, 0, 0, 0, 0, 0, 0, Convert.ToInt32(repartidor.Codigo), 0, 0, 0, 0, descripciones(j), repartidor.Nombre)
                         End If
                     End If
                     ' Total and commission are reset for each product and driver pair, so sales
@@ -257,7 +257,7 @@ Partial Public Class SalesReports3
                         End If
                         If esComisionable = True And porcentaje > 0 Then
                             comision = (total * porcentaje) / 100
-                            CommissionResultTable2.axgx(j, SqlHelper.FechaMinima, plus(j), total, porcentaje, comision, 0, 0, 0, 0, 0, 0, Convert.ToInt32(repartidor.Codigo), 0, 0, 0, 0, descripciones(j), repartidor.Nombre)
+                            CommissionResultTable2.axgx(j, zSQL.FechaMinima, plus(j), total, porcentaje, comision, 0, 0, 0, 0, 0, 0, Convert.ToInt32(repartidor.Codigo), 0, 0, 0, 0, descripciones(j), repartidor.Nombre)
                         End If
                     End If
                     ' Reset per product and driver, as in the plain pass.

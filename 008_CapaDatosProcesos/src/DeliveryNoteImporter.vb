@@ -382,7 +382,7 @@ Partial Public Class DeliveryNoteImporter
 
                     ' The rate is matched against the Iva column of the table loaded once before
                     ' the loop. The value used is the one after FPorcentaje, not the raw XML rate.
-                    bf = "Iva=" & CapaUtil.SqlHelper.Numero(tipoivaaplicado)
+                    bf = "Iva=" & CapaUtil.zSQL.Numero(tipoivaaplicado)
 
                     Dim f As CapaDatos.VatDataSet.IvaRow = Nothing
                     ' If several Iva rows share the rate, the first one returned supplies the code

@@ -100,7 +100,7 @@ Partial Public Class DeliveryNoteInvoicer2
             ' Both customer bounds are inclusive. Only notes not yet invoiced and not flagged
             ' Enviado_Comunicaciones are taken.
             vSql = Aux_filtro & " AND Facturado = 'False' AND Enviado_Comunicaciones = 'False' AND Codigo_Cliente >= " & CliIni &
-            " AND Codigo_Cliente <= " & CliFin & " AND " & SqlHelper.FechaEntre("Fecha_Albaran", FecIni, FecFin)
+            " AND Codigo_Cliente <= " & CliFin & " AND " & CapaUtil.zSQL.FechaEntre("Fecha_Albaran", FecIni, FecFin)
             ZAdapter.Fill(vAdaptadorTemp, "*", "AlbaranesVenta_Cabecera", vSql, "Codigo_Cliente,Fecha_Albaran", False, True, "")
         Else
             If vVentaTabla Is Nothing Then
@@ -110,11 +110,11 @@ Partial Public Class DeliveryNoteInvoicer2
                 If Num_Albaran = 0 Then
                     vSql = "Serie = '" & Serie.Replace("'", "''") & "'" &
                     "  AND Facturado = 'False'" & " AND Enviado_Comunicaciones = 'False' AND Codigo_Cliente >= " & CliIni &
-                    " AND Codigo_Cliente <= " & CliFin & " AND " & SqlHelper.FechaEntre("Fecha_Albaran", FecIni, FecFin)
+                    " AND Codigo_Cliente <= " & CliFin & " AND " & CapaUtil.zSQL.FechaEntre("Fecha_Albaran", FecIni, FecFin)
                 Else
                     vSql = "Serie = '" & Serie.Replace("'", "''") & "'" &
                         "  AND Facturado = 'False'" & " AND Enviado_Comunicaciones = 'False' AND Num_Albaran = " & Num_Albaran & " AND Codigo_Cliente >= " & CliIni &
-                        " AND Codigo_Cliente <= " & CliFin & " AND " & SqlHelper.FechaEntre("Fecha_Albaran", FecIni, FecFin)
+                        " AND Codigo_Cliente <= " & CliFin & " AND " & CapaUtil.zSQL.FechaEntre("Fecha_Albaran", FecIni, FecFin)
                 End If
 
                 ZAdapter.Fill(vAdaptadorTemp, "*", "AlbaranesVenta_Cabecera", vSql, "Codigo_Cliente,Fecha_Albaran", False, True, "")

@@ -117,7 +117,7 @@ Partial Class SalesReports
                     tmpClave = CDec(CStr(Plus(tmp)).PadLeft(13, "0"c) & "9")
                     ' The first argument is the product's index. All rows of the same product
                     ' share it.
-                    Tabla.AddGeneralRow(tmp, SqlHelper.FechaMinima, tmpTotalUnidades, tmpTotalImporte, Plus(tmp), 0, tmpDeparPlu, Fila.Salon, Fila.Comensales, 0, 0, tmpClave, 0, 0, 0, 0, 0, Nombres(tmp), tmpNomDeparPlu, tmpSalon, "", "", "", "", "", "", "")
+                    Tabla.AddGeneralRow(tmp, zSQL.FechaMinima, tmpTotalUnidades, tmpTotalImporte, Plus(tmp), 0, tmpDeparPlu, Fila.Salon, Fila.Comensales, 0, 0, tmpClave, 0, 0, 0, 0, 0, Nombres(tmp), tmpNomDeparPlu, tmpSalon, "", "", "", "", "", "", "")
                     tmpTotalUnidades = 0
                     tmpTotalImporte = 0
                 Next
@@ -235,7 +235,7 @@ Partial Class SalesReports
                     ' plain row.
                     tmpClave = CDec(CStr(Plus(tmp)).PadLeft(13, "0"c) & "99")
                     ii = ii + 1
-                    Tabla.AddGeneralRow(ii, SqlHelper.FechaMinima, tmpTotalUnidades, tmpTotalImporte, Plus(tmp), 0, tmpDeparPlu, Fila.Salon, Fila.Comensales, 0, 0, tmpClave, 0, 0, 0, 0, 0, Nombres(tmp), tmpNomDeparPlu, tmpSalon, "", "", "", "", "", "", "")
+                    Tabla.AddGeneralRow(ii, zSQL.FechaMinima, tmpTotalUnidades, tmpTotalImporte, Plus(tmp), 0, tmpDeparPlu, Fila.Salon, Fila.Comensales, 0, 0, tmpClave, 0, 0, 0, 0, 0, Nombres(tmp), tmpNomDeparPlu, tmpSalon, "", "", "", "", "", "", "")
                     tmpTotalUnidades = 0
                     tmpTotalImporte = 0
                 Next

@@ -64,7 +64,7 @@ Public Class DocumentSalesQuery
         ' Every detail query below embeds sQueryDocs as a subquery, so payments, lines and extras
         ' cover exactly the headers of the requested page.
         sQueryFiltrado = $"WHERE Documentos_Cabecera.Terminal = {terminal} AND 
-                                                            {SqlHelper.FechaEntre("Documentos_Cabecera.Fecha", fechaDesde, fechaHasta)} " & condiDocType
+                                                            {zSQL.FechaEntre("Documentos_Cabecera.Fecha", fechaDesde, fechaHasta)} " & condiDocType
 
 
         Dim sQueryDocs As String

@@ -11,7 +11,7 @@ Partial Public Class DocumentoVenta
 
 #Region "Asignasr los valores iniciales de la tabla"
     ''' <summary>
-    ''' Gives every header field a defined value before use. Dates start at SqlHelper.FechaMinima,
+    ''' Gives every header field a defined value before use. Dates start at zSQL.FechaMinima,
     ''' GUIDs at zGUID.VALOR_NULO, text at "" and flags at False. The exceptions are IVA_Incluido =
     ''' True and Turno = 1. A column added to the header needs a default here as well.
     ''' </summary>
@@ -19,7 +19,7 @@ Partial Public Class DocumentoVenta
         Cabecera.Tipo = 0
         Cabecera.Numero = 0
         Cabecera.Terminal = 0
-        Cabecera.Fecha = SqlHelper.FechaMinima
+        Cabecera.Fecha = zSQL.FechaMinima
 
         Cabecera.Numero_Documento = ""
 
@@ -79,14 +79,14 @@ Partial Public Class DocumentoVenta
         Cabecera.Total_Con_Propina = 0
         Cabecera.IVA_Incluido = True
         Cabecera.Turno = 1
-        Cabecera.Hora_Apertura = SqlHelper.FechaMinima
-        Cabecera.Hora_Cierre = SqlHelper.FechaMinima
+        Cabecera.Hora_Apertura = zSQL.FechaMinima
+        Cabecera.Hora_Cierre = zSQL.FechaMinima
         Cabecera.Empleado_Apertura = 0
         Cabecera.Empleado_Cierre = 0
         Cabecera.Origen_Comanda = 0
         Cabecera.Repartidor = 0
-        Cabecera.Hora_Salida_Repartidor = SqlHelper.FechaMinima
-        Cabecera.Hora_Llegada_Repartidor = SqlHelper.FechaMinima
+        Cabecera.Hora_Salida_Repartidor = zSQL.FechaMinima
+        Cabecera.Hora_Llegada_Repartidor = zSQL.FechaMinima
         Cabecera.Num_Comanda_SD = 0
         Cabecera.Num_Impresiones = 0
         Cabecera.Salon = 0
@@ -108,11 +108,11 @@ Partial Public Class DocumentoVenta
         Cabecera.Facturado = False
         Cabecera.Num_Documento_Facturado = 0
         Cabecera.TPV_Documento_Facturado = 0
-        Cabecera.Fecha_Documento_Facturado = SqlHelper.FechaMinima
+        Cabecera.Fecha_Documento_Facturado = zSQL.FechaMinima
         Cabecera.Rectificada = False
         Cabecera.Tipo_Fra_Rectificada = 0
         Cabecera.Numero_Fra_Rectificada = 0
-        Cabecera.Fecha_Fra_Rectificada = SqlHelper.FechaMinima
+        Cabecera.Fecha_Fra_Rectificada = zSQL.FechaMinima
         Cabecera.Fra_Rectificada = ""
         Cabecera.Personal = False
         Cabecera.Regalo = False
@@ -152,7 +152,7 @@ Partial Public Class DocumentoVenta
         Cabecera.Cambio_Divisas_Gibraltar = 0
 
         Cabecera.Weblink = False
-        Cabecera.Fecha_Sistema = SqlHelper.FechaMinima
+        Cabecera.Fecha_Sistema = zSQL.FechaMinima
 
         Cabecera.NumImpresiones_Comprobante = 0
         Cabecera.CodigoRecever = ""
@@ -174,10 +174,10 @@ Partial Public Class DocumentoVenta
         Cabecera.AbonoPorTraspasoHotel = False
         Cabecera.Serie_Documento_Abonado = ""
         Cabecera.Numero_Documento_Abonado = 0
-        Cabecera.Fecha_Documento_Abonado = SqlHelper.FechaMinima
+        Cabecera.Fecha_Documento_Abonado = zSQL.FechaMinima
         Cabecera.Serie_Documento_Abono = ""
         Cabecera.Numero_Documento_Abono = 0
-        Cabecera.Fecha_Documento_Abono = SqlHelper.FechaMinima
+        Cabecera.Fecha_Documento_Abono = zSQL.FechaMinima
         Cabecera.FacturacionBloqueada = False
         Cabecera.LoyaltyClientId = ""
         Cabecera.LoyaltyDiscountsIds = ""
@@ -834,7 +834,7 @@ Partial Public Class DocumentoVenta
         Cabecera.Repartidor = Comanda.Cabecera.Repartidor
 
         Cabecera.Hora_Salida_Repartidor = Cabecera.Hora_Cierre
-        Cabecera.Hora_Llegada_Repartidor = SqlHelper.FechaMinima
+        Cabecera.Hora_Llegada_Repartidor = zSQL.FechaMinima
         If Comanda.Cabecera.Tipo = 2 Then
             Cabecera.Num_Comanda_SD = Comanda.Cabecera.Numero_Referencia
         Else
@@ -918,12 +918,12 @@ Partial Public Class DocumentoVenta
         Cabecera.Facturado = False
         Cabecera.Num_Documento_Facturado = 0
         Cabecera.TPV_Documento_Facturado = 0
-        Cabecera.Fecha_Documento_Facturado = SqlHelper.FechaMinima
+        Cabecera.Fecha_Documento_Facturado = zSQL.FechaMinima
 
         Cabecera.Rectificada = False
         Cabecera.Tipo_Fra_Rectificada = 0
         Cabecera.Numero_Fra_Rectificada = 0
-        Cabecera.Fecha_Fra_Rectificada = SqlHelper.FechaMinima
+        Cabecera.Fecha_Fra_Rectificada = zSQL.FechaMinima
         Cabecera.Fra_Rectificada = ""
 
         Cabecera.Personal = Comanda.Cabecera.Personal
@@ -1435,7 +1435,7 @@ Partial Public Class DocumentoVenta
             ' then this document's own sub-rows are merged on top.
             If Cabecera.Tipo = 4 Then
                 Dim TaMenus As New zTableAdapter
-                Dim FiltroAlbaran As String = String.Format("(codNumero = {0}) And (codSerie = {1})", Cabecera.Numero, SqlHelper.Cadena(Cabecera.Serie))
+                Dim FiltroAlbaran As String = String.Format("(codNumero = {0}) And (codSerie = {1})", Cabecera.Numero, zSQL.Cadena(Cabecera.Serie))
                 Dim DesdeMenus As String = "SubLineasAlbaran INNER JOIN" & vbCrLf &
                     "                         Documentos_Menus ON SubLineasAlbaran.Serie = Documentos_Menus.Serie And " & vbCrLf &
                     "                                                SubLineasAlbaran.Numero = Documentos_Menus.Numero And " & vbCrLf &
@@ -1486,7 +1486,7 @@ Partial Public Class DocumentoVenta
 
         If AppConfiguration.IsPackageFeatureEnabled() Then
             Dim TaTyC As New zTableAdapter
-            Dim FiltroTyC As String = String.Format("(Numero = {0}) AND (Serie = {1})", Cabecera.Numero, SqlHelper.Cadena(Cabecera.Serie))
+            Dim FiltroTyC As String = String.Format("(Numero = {0}) AND (Serie = {1})", Cabecera.Numero, zSQL.Cadena(Cabecera.Serie))
             TaTyC.Fill(Datos.DocLinTyCImpresionAux, "*", "DocLinTyCImpresionAux", FiltroTyC, "", False, True, "")
             Dim FilasTyC As DsDocumentos.DocLinTyCImpresionAuxRow() = DirectCast(Datos.DocLinTyCImpresionAux.Select(), DsDocumentos.DocLinTyCImpresionAuxRow())
             If FilasTyC.Length > 0 Then
@@ -1518,7 +1518,7 @@ Partial Public Class DocumentoVenta
 
         Dim TaImpresion As New zTableAdapter
         TaImpresion.MostrarMensajesError = False
-        Dim Filtro As String = String.Format(" Serie = {0} AND Numero = {1} ", SqlHelper.Cadena(Cabecera.Serie), Cabecera.Numero)
+        Dim Filtro As String = String.Format(" Serie = {0} AND Numero = {1} ", zSQL.Cadena(Cabecera.Serie), Cabecera.Numero)
         TaImpresion.Fill(Datos.DocImpresionAux, "*", "DocImpresionAux", Filtro, "", False, True, "")
 
         ' Nothing is returned only when there is no print row in the database, none can be
@@ -1697,7 +1697,7 @@ Partial Public Class DocumentoVenta
         ' decides whether detail rows are included.
         If Cabecera.Tipo = 4 Then
             Dim TaSubLineas As New zTableAdapter
-            Dim FiltroSubLineas As String = String.Format("(codNumero = {0}) And codSerie = {1}  and Imprimir_Linea = 1", Cabecera.Numero, SqlHelper.Cadena(Cabecera.Serie))
+            Dim FiltroSubLineas As String = String.Format("(codNumero = {0}) And codSerie = {1}  and Imprimir_Linea = 1", Cabecera.Numero, zSQL.Cadena(Cabecera.Serie))
             TaSubLineas.Fill(Datos.SubLineasAlbaran, "*", "SubLineasAlbaran", FiltroSubLineas, "", False, True, "")
             CargarDetalleImpresionAlbaran(Datos, Copias, Modo < 3)
         Else

@@ -91,12 +91,12 @@ Partial Public Class ExportService
 				While dFechaActual <= dFechaFor
 					' Headers filter on Fecha_Albaran and lines filter on Fecha. Each file then
 					' holds exactly the documents of that day.
-					sFechaFlt = SqlHelper.FechaIgual("Fecha_Albaran", dFechaActual)
+					sFechaFlt = zSQL.FechaIgual("Fecha_Albaran", dFechaActual)
 					'Capturo Sentencia SQL de Exportacion
 					vdv = SentenciaExportacion(Traduc(6865), dtLineas, "AlbaranesC_Cabecera", 70, drConfig.Prefijo, oInfoDir, drConfig.TipoExport, dFechaActual, sFechaFlt, 0, sFlt, sep_txt, sFlt)
 					If vdv.Length > 0 Then Return vdv
 
-					sFechaFlt = SqlHelper.FechaIgual("Fecha", dFechaActual)
+					sFechaFlt = zSQL.FechaIgual("Fecha", dFechaActual)
 					'Capturo Sentencia SQL de Exportacion
 					vdv = SentenciaExportacion(Traduc(6866), dtLineas, "AlbaranesC_Lineas", 71, drConfig.Prefijo, oInfoDir, drConfig.TipoExport, dFechaActual, sFechaFlt, 0, sFlt2, sep_txt, sFlt2)
 					If vdv.Length > 0 Then Return vdv
@@ -111,12 +111,12 @@ Partial Public Class ExportService
 				dFechaActual = FechaInicio
 				dFechaFor = FechaFin
 				While dFechaActual <= dFechaFor
-					sFechaFlt = SqlHelper.FechaIgual("Fecha_Albaran", dFechaActual)
+					sFechaFlt = zSQL.FechaIgual("Fecha_Albaran", dFechaActual)
 					'Capturo Sentencia SQL de Exportacion
 					vdv = SentenciaExportacion(Traduc(6865), dtLineas, "AlbaranesVenta_Cabecera", 90, drConfig.Prefijo, oInfoDir, drConfig.TipoExport, dFechaActual, sFechaFlt, 0, sFlt, sep_txt, sFlt)
 					If vdv.Length > 0 Then Return vdv
 
-					sFechaFlt = SqlHelper.FechaIgual("Fecha", dFechaActual)
+					sFechaFlt = zSQL.FechaIgual("Fecha", dFechaActual)
 					'Capturo Sentencia SQL de Exportacion
 					vdv = SentenciaExportacion(Traduc(6866), dtLineas, "AlbaranesVenta_Lineas", 91, drConfig.Prefijo, oInfoDir, drConfig.TipoExport, dFechaActual, sFechaFlt, 0, sFlt2, sep_txt, sFlt2)
 					If vdv.Length > 0 Then Return vdv
@@ -129,7 +129,7 @@ Partial Public Class ExportService
 				dFechaActual = FechaInicio
 				dFechaFor = FechaFin
 				While dFechaActual <= dFechaFor
-					sFechaFlt = SqlHelper.FechaIgual("Fecha_Factura", dFechaActual)
+					sFechaFlt = zSQL.FechaIgual("Fecha_Factura", dFechaActual)
 					'Capturo Sentencia SQL de Exportacion
 					vdv = SentenciaExportacionFacturas(dtLineas, "FacturasVenta_Cabecera", drConfig.Prefijo, oInfoDir, CInt(drConfig.TipoExport), dFechaActual, sFechaFlt, sFlt, sep_txt, sFlt)
 					If vdv.Length > 0 Then Return vdv
@@ -144,7 +144,7 @@ Partial Public Class ExportService
 				While dFechaActual <= dFechaFor
 					' Purchase invoices are split by day on Fecha_Recepcion, not on the invoice
 					' date.
-					sFechaFlt = SqlHelper.FechaIgual("Fecha_Recepcion", dFechaActual)
+					sFechaFlt = zSQL.FechaIgual("Fecha_Recepcion", dFechaActual)
 					'Capturo Sentencia SQL de Exportacion
 					vdv = SentenciaExportacionFacturasC(dtLineas, "FacturasC_Cabecera", drConfig.Prefijo, oInfoDir, CInt(drConfig.TipoExport), dFechaActual, sFechaFlt, sFlt, sep_txt, sFlt)
 					If vdv.Length > 0 Then Return vdv
@@ -178,7 +178,7 @@ Partial Public Class ExportService
 				dFechaFor = FechaFin
 				While dFechaActual <= dFechaFor
 					'Capturo Sentencia SQL de Exportacion
-					sFechaFlt = SqlHelper.FechaIgual("Fecha", dFechaActual)
+					sFechaFlt = zSQL.FechaIgual("Fecha", dFechaActual)
 					' Adjustment lines and sublines share the day filter. Their key lists are
 					' Fecha,Linea and Fecha,Linea,Sublinea.
 					vdv = SentenciaExportacion(Traduc(567), dtLineas, "Regularizaciones_Lineas", 220, drConfig.Prefijo, oInfoDir, drConfig.TipoExport, dFechaActual, sFechaFlt, 0, "Fecha,Linea", sep_txt, "Fecha,Linea")
@@ -247,9 +247,9 @@ Partial Public Class ExportService
 		nTermFin = CInt(drConfig.Term_fin)
 
 		' Fecha Inicio
-		If FechaInicio < SqlHelper.FechaMinima OrElse FechaInicio > SqlHelper.FechaMaxima Then Return New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.Error_fecha_inicio)
+		If FechaInicio < zSQL.FechaMinima OrElse FechaInicio > zSQL.FechaMaxima Then Return New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.Error_fecha_inicio)
 		' Fecha Final
-		If FechaFin < SqlHelper.FechaMinima OrElse FechaFin > SqlHelper.FechaMaxima Then Return New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.Error_fecha_fin)
+		If FechaFin < zSQL.FechaMinima OrElse FechaFin > zSQL.FechaMaxima Then Return New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.Error_fecha_fin)
 		'Rango de fechas
 		If FechaInicio > FechaFin Then Return New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.Error_rangos)
 

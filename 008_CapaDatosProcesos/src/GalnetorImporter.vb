@@ -1058,7 +1058,7 @@ Partial Public Class GalnetorImporter
                             ' A file counts as already imported when any header has the same
                             ' supplier note code and the same date; the supplier is not part of
                             ' the match. Quotes in the code are doubled for the SQL literal.
-                            tp.Fill(dtAlbaranesC, "*", "AlbaranesC_Cabecera", "Cod_Alba_Proveedor='" & CodAlbaranProveedor.Replace("'", "''") & "' AND " & CapaUtil.SqlHelper.FechaIgual("Fecha_Albaran", Fecha), "", False, True, "")
+                            tp.Fill(dtAlbaranesC, "*", "AlbaranesC_Cabecera", "Cod_Alba_Proveedor='" & CodAlbaranProveedor.Replace("'", "''") & "' AND " & CapaUtil.zSQL.FechaIgual("Fecha_Albaran", Fecha), "", False, True, "")
 
                             Dim drAlbC As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow = Nothing
                             For Each dr1 As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow In dtAlbaranesC.Select
@@ -1257,7 +1257,7 @@ Partial Public Class GalnetorImporter
 
                             ' The rate read from the line must exist in the Iva table. The report
                             ' quotes the raw four-digit field.
-                            tiva.Fill(dtiva, "*", "Iva", "Iva=" & CapaUtil.SqlHelper.Numero(PorIva), "", False, True, "")
+                            tiva.Fill(dtiva, "*", "Iva", "Iva=" & CapaUtil.zSQL.Numero(PorIva), "", False, True, "")
 
                             Rowiva = Nothing
                             For Each Dr1 As CapaDatos.VatDataSet.IvaRow In dtiva.Select

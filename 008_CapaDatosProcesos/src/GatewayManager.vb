@@ -101,7 +101,7 @@ Partial Public Class GatewayManager
 		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
 			' Here the filter needs Servidor to equal the device IP exactly, unlike Tipo 7 above,
 			' so a row with a port suffix never matches.
-			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 9 AND Servidor = {SqlHelper.Cadena(_device.IP)}")
+			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 9 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim TefEmbedAndroid_Sola As New HttpTerminalGateway(row.Servidor, 0, True, 0, row.TipoImpresion, _log, config.GeneralConfig.PaytefHTTP_NO_TarjetaEnDevolucion)
 				TefEmbedAndroid_Sola.Printer = New ProcessStateHolder
 				_gateways.Add(PaymentGatewayManager.TipoPasarela.Android_TefEmbebidoHandySola, TefEmbedAndroid_Sola)
@@ -121,7 +121,7 @@ Partial Public Class GatewayManager
 		End If
 
 		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
-			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 11 AND Servidor = {SqlHelper.Cadena(_device.IP)}")
+			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 11 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim Terminal_Sola As New TerminalGateway(row.Servidor, True, _log)
 				Terminal_Sola.Printer = New ProcessStateHolder()
 				_gateways.Add(PaymentGatewayManager.TipoPasarela.Android_TerminalSola, Terminal_Sola)
@@ -177,7 +177,7 @@ Partial Public Class GatewayManager
 
 		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
 
-			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Servidor = {SqlHelper.Cadena(_device.IP)} AND Tipo = 27")
+			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Servidor = {zSQL.Cadena(_device.IP)} AND Tipo = 27")
 				Dim reciboClienteTiposImpresion As TipoImpresionUnReciboEnVenta
 				Dim reciboEstableTiposImpresion As TipoImpresionUnReciboEnVenta
 
@@ -217,7 +217,7 @@ Partial Public Class GatewayManager
 		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
 
 			' As with Tipo 9, Servidor must equal the device IP exactly.
-			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Servidor = {SqlHelper.Cadena(_device.IP)} AND Tipo = 29")
+			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Servidor = {zSQL.Cadena(_device.IP)} AND Tipo = 29")
 				Dim Gestor As New PrintablePaymentGateway(PaymentGatewayManager.TipoPasarela.GlobalPaymentAgnosticaAndroid, row.ReciboClienteTipoImp, row.ReciboEstablecimientoTipoImp)
 				_gateways.Add(PaymentGatewayManager.TipoPasarela.GlobalPaymentAgnosticaAndroid, Gestor)
 				Exit For
@@ -244,7 +244,7 @@ Partial Public Class GatewayManager
 		' Android_TerminalRemota is a different key from Android_TerminalSola, so Tipo 11 and Tipo
 		' 31 rows for the same IP can both register.
 		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
-			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 31 AND Servidor = {SqlHelper.Cadena(_device.IP)}")
+			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 31 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim Gestor As New TerminalGateway(row.Servidor, True, _log)
 				Gestor.Printer = New ProcessStateHolder
 				_gateways.Add(PaymentGatewayManager.TipoPasarela.Android_TerminalRemota, Gestor)

@@ -16,9 +16,9 @@ Public Class HeaderDefaults
     Protected Overrides Sub ValoresInicialesCabecera(ByRef r As DataRow)
         With afnw
             .Codigo = 1
-            ' A new record starts with SqlHelper.FechaMaxima as its modification date, the latest
+            ' A new record starts with zSQL.FechaMaxima as its modification date, the latest
             ' date available, not the current time.
-            .FechaModificacion = SqlHelper.FechaMaxima
+            .FechaModificacion = zSQL.FechaMaxima
 
             ' Zero means no password is set.
             .Password = 0

@@ -866,7 +866,7 @@ sigl:
                     dfechal = CDate(sfechaes)
                     ' A note with the same supplier note code and date already stored means the
                     ' whole file is skipped. Quotes are doubled for the SQL text.
-                    lc.Fill(aca, "*", "AlbaranesC_Cabecera", "Cod_Alba_Proveedor='" & slinidfac.Replace("'", "''") & "' AND " & CapaUtil.SqlHelper.FechaIgual("Fecha_Albaran", dfechal), "", False, True, "")
+                    lc.Fill(aca, "*", "AlbaranesC_Cabecera", "Cod_Alba_Proveedor='" & slinidfac.Replace("'", "''") & "' AND " & CapaUtil.zSQL.FechaIgual("Fecha_Albaran", dfechal), "", False, True, "")
                     ' Reset first because an empty Select leaves the loop variable unchanged.
                     aca_rowc = Nothing
                     Dim qacc As DataRow()
@@ -1013,7 +1013,7 @@ sigl:
                 dIVA = zPrecio_Import(scodigo_articulo)
 
                 ' The VAT code is found by its rate. A rate with no row drops the line.
-                liva.Fill(viva, "*", "Iva", "Iva=" & CapaUtil.SqlHelper.Numero(dIVA), "", False, True, "")
+                liva.Fill(viva, "*", "Iva", "Iva=" & CapaUtil.zSQL.Numero(dIVA), "", False, True, "")
                 iva_row = Nothing
                 Dim qiva As DataRow()
                 qiva = viva.Select()

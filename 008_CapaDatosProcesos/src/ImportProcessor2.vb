@@ -984,7 +984,7 @@ Partial Public Class ImportProcessor2
                 ' A file whose supplier note code and date match an existing purchase note header
                 ' is treated as already imported. Single quotes in the code are doubled so the
                 ' code stays one SQL string literal.
-                headerAdapter.Fill(headers, "*", "AlbaranesC_Cabecera", "Cod_Alba_Proveedor='" & supplierNoteCode.Replace("'", "''") & "' AND " & CapaUtil.SqlHelper.FechaIgual("Fecha_Albaran", noteDate), "", False, True, "")
+                headerAdapter.Fill(headers, "*", "AlbaranesC_Cabecera", "Cod_Alba_Proveedor='" & supplierNoteCode.Replace("'", "''") & "' AND " & CapaUtil.zSQL.FechaIgual("Fecha_Albaran", noteDate), "", False, True, "")
                 header = Nothing
                 For Each item As DataRow In headers.Select()
                   header = CType(item, CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow)
@@ -1149,7 +1149,7 @@ Partial Public Class ImportProcessor2
                                 ' and the file's rate are stored on the line. A rate missing from
                                 ' the VAT table drops just this line; the note is still saved with
                                 ' its other lines.
-                                vatRateAdapter.Fill(vatTable, "*", "Iva", "Iva=" & CapaUtil.SqlHelper.Numero(vatRate), "", False, True, "")
+                                vatRateAdapter.Fill(vatTable, "*", "Iva", "Iva=" & CapaUtil.zSQL.Numero(vatRate), "", False, True, "")
                                 vatRow = Nothing
                                 For Each item As DataRow In vatTable.Select()
                                   vatRow = CType(item, CapaDatos.VatDataSet.IvaRow)

@@ -157,7 +157,7 @@ Partial Public Class ImportRoutines
                 Exit Sub
             End If
 
-            filter = "Iva=" & SqlHelper.Numero(vatRateH)
+            filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateH)
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
                 vatRow = CType(row, VatDataSet.IvaRow)
@@ -747,7 +747,7 @@ Partial Public Class ImportRoutines
                     Exit Sub
                 End If
 
-                filter = "Iva=" & SqlHelper.Numero(vatRateH)
+                filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateH)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
                     vatRow = CType(row, VatDataSet.IvaRow)

@@ -84,7 +84,7 @@ Partial Public Class SalesReports3
             'recorrer todos los docum_cabe1 buscando sus FPs
             For Each cabecera In TablaCabeceras.Select()
                 encontrado = False
-                condicion = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", SqlHelper.Cadena(cabecera.Serie), cabecera.Numero)
+                condicion = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", zSQL.Cadena(cabecera.Serie), cabecera.Numero)
 
                 For Each pago In pagos.Select(condicion)
                     cabecera.Primera_FormaPago = pago.Forma_Pago
@@ -108,7 +108,7 @@ Partial Public Class SalesReports3
                 ' terminal and reset before this row is added.
                 If terminalAnterior <> 0 And cabecera.Terminal <> terminalAnterior Then
                     For indice = 0 To 99
-                        If bases(indice) <> 0 Then TablaResumenIva.AddIvaRow(indice, SqlHelper.FechaMinima(), tiposIva(indice), bases(indice), cuotas(indice), 0, 0, 0, NombreMoneda, " ", " ", terminalAnterior)
+                        If bases(indice) <> 0 Then TablaResumenIva.AddIvaRow(indice, zSQL.FechaMinima(), tiposIva(indice), bases(indice), cuotas(indice), 0, 0, 0, NombreMoneda, " ", " ", terminalAnterior)
                     Next indice
 
                     For indice = 0 To 99
@@ -132,7 +132,7 @@ Partial Public Class SalesReports3
                     ' Code 0 is never summarised, and slot 0 is neither reset nor written.
                     For indice = 1 To 99
                         If codigosFp(indice) > 0 Then
-                            TablaResumenFp.AddFpRow(indice, SqlHelper.FechaMinima(), codigosFp(indice), importesFp(indice), 0, numPagos(indice), 0, 0, descripcionesFp(indice), " ", " ", terminalAnterior)
+                            TablaResumenFp.AddFpRow(indice, zSQL.FechaMinima(), codigosFp(indice), importesFp(indice), 0, numPagos(indice), 0, 0, descripcionesFp(indice), " ", " ", terminalAnterior)
                         End If
                     Next indice
 
@@ -230,7 +230,7 @@ Partial Public Class SalesReports3
                 ' The loop only writes totals on a terminal change, so the last terminal's totals
                 ' are written here.
                 If bases(indice) <> 0 Then
-                    TablaResumenIva.AddIvaRow(indice, SqlHelper.FechaMinima(), tiposIva(indice), bases(indice), cuotas(indice), 0, 0, 0, NombreMoneda, " ", " ", terminalAnterior)
+                    TablaResumenIva.AddIvaRow(indice, zSQL.FechaMinima(), tiposIva(indice), bases(indice), cuotas(indice), 0, 0, 0, NombreMoneda, " ", " ", terminalAnterior)
                 End If
             Next
             For Each pago In pagos.Select("Terminal = " & CStr(terminalAnterior))
@@ -245,7 +245,7 @@ Partial Public Class SalesReports3
             Next pago
             For indice = 1 To 99
                 If codigosFp(indice) > 0 Then
-                    TablaResumenFp.AddFpRow(indice, SqlHelper.FechaMinima(), codigosFp(indice), importesFp(indice), 0, numPagos(indice), 0, 0, descripcionesFp(indice), " ", " ", terminalAnterior)
+                    TablaResumenFp.AddFpRow(indice, zSQL.FechaMinima(), codigosFp(indice), importesFp(indice), 0, numPagos(indice), 0, 0, descripcionesFp(indice), " ", " ", terminalAnterior)
                 End If
             Next indice
 

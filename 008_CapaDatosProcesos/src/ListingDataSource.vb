@@ -396,7 +396,7 @@ Partial Public Class SalesReports3
             For Each DtLinea In DtDocumentos.Select()
                 TiEnc = False
                 'Modo de pago
-                CadenasFp = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", SqlHelper.Cadena(DtLinea.Serie), DtLinea.Numero)
+                CadenasFp = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", zSQL.Cadena(DtLinea.Serie), DtLinea.Numero)
 
                 For Each RowFp In DtFP.Select(CadenasFp)
                     DtLinea.Primera_FormaPago = RowFp.Forma_Pago
@@ -425,7 +425,7 @@ Partial Public Class SalesReports3
                 If TerminalActual <> 0 And DtLinea.Terminal <> TerminalActual Then
                     For IvaP = 0 To 99
                         ' Only rate slots with a nonzero accumulated base become summary rows.
-                        If TotalesFp(IvaP) <> 0 Then DtResumenIva.AddIvaRow(IvaP, SqlHelper.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, monedero, " ", " ", TerminalActual)
+                        If TotalesFp(IvaP) <> 0 Then DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, monedero, " ", " ", TerminalActual)
                     Next
                     For IvaP = 0 To 99
                         TotalesIva(IvaP) = 0
@@ -450,7 +450,7 @@ Partial Public Class SalesReports3
                     Next
                     For IvaP = 1 To 99
                         If DatosTerminal(IvaP) > 0 Then
-                            DtResumenFp.AddFpRow(IvaP, SqlHelper.FechaMinima(), DatosTerminal(IvaP), TotFp(IvaP), 0, Numerico(IvaP), 0, 0, CodigoFp(IvaP), " ", " ", TerminalActual)
+                            DtResumenFp.AddFpRow(IvaP, zSQL.FechaMinima(), DatosTerminal(IvaP), TotFp(IvaP), 0, Numerico(IvaP), 0, 0, CodigoFp(IvaP), " ", " ", TerminalActual)
                         End If
                     Next
                     ' A payment total that differs from the sum of Total_Documento adds a row with
@@ -458,7 +458,7 @@ Partial Public Class SalesReports3
                     ' 140.00 give a 10.00 row.
                     If sTotalT <> sTerminalTotales Then
                         sDiferenciaTotales = sTerminalTotales - sTotalT
-                        DtResumenFp.AddFpRow(100, SqlHelper.FechaMinima(), 0, sDiferenciaTotales, 0, 0, 0, 0, Traduc(5889), " ", " ", TerminalActual)
+                        DtResumenFp.AddFpRow(100, zSQL.FechaMinima(), 0, sDiferenciaTotales, 0, 0, 0, 0, Traduc(5889), " ", " ", TerminalActual)
                     End If
                     ' Per-terminal payment accumulators are cleared only after the rows and the
                     ' mismatch line for TerminalActual have been added.
@@ -579,7 +579,7 @@ Partial Public Class SalesReports3
             'De salida
             For IvaP = 0 To 99
                 If TotalesFp(IvaP) <> 0 Then
-                    DtResumenIva.AddIvaRow(IvaP, SqlHelper.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, monedero, " ", " ", TerminalActual)
+                    DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, monedero, " ", " ", TerminalActual)
                 End If
             Next
             For Each RowFp In DtFP.Select("Terminal =" & TerminalActual)
@@ -597,13 +597,13 @@ Partial Public Class SalesReports3
             '----------------------------------------------------------
             For IvaP = 1 To 99
                 If DatosTerminal(IvaP) > 0 Then
-                    DtResumenFp.AddFpRow(IvaP, SqlHelper.FechaMinima(), DatosTerminal(IvaP), TotFp(IvaP), 0, Numerico(IvaP), 0, 0, CodigoFp(IvaP), " ", " ", TerminalActual)
+                    DtResumenFp.AddFpRow(IvaP, zSQL.FechaMinima(), DatosTerminal(IvaP), TotFp(IvaP), 0, Numerico(IvaP), 0, 0, CodigoFp(IvaP), " ", " ", TerminalActual)
                 End If
             Next
             'De cuadre de cierre
             If sTotalT <> sTerminalTotales Then
                 sDiferenciaTotales = sTerminalTotales - sTotalT
-                DtResumenFp.AddFpRow(100, SqlHelper.FechaMinima(), 0, sDiferenciaTotales, 0, 0, 0, 0, Traduc(5889), " ", " ", TerminalActual)
+                DtResumenFp.AddFpRow(100, zSQL.FechaMinima(), 0, sDiferenciaTotales, 0, 0, 0, 0, Traduc(5889), " ", " ", TerminalActual)
             End If
 
 

@@ -42,9 +42,9 @@ Partial Public Class NativeInvoiceDocument
             RegistroFactura.Fra_Rectidicada_Serie = FacturaRectificada.Serie
             RegistroFactura.Fra_Rectificada_NumFactura = FacturaRectificada.NumFactura
             RegistroFactura.Fra_Rectificada_Importe = FacturaRectificada.Quantity
-            ' DateTime.MinValue is mapped to SqlHelper.FechaMinima(), the same empty-date marker
+            ' DateTime.MinValue is mapped to zSQL.FechaMinima(), the same empty-date marker
             ' written when there is no rectified invoice.
-            RegistroFactura.Fra_Rectificada_Fecha = If(FacturaRectificada.Fecha = DateTime.MinValue, SqlHelper.FechaMinima(), FacturaRectificada.Fecha)
+            RegistroFactura.Fra_Rectificada_Fecha = If(FacturaRectificada.Fecha = DateTime.MinValue, zSQL.FechaMinima(), FacturaRectificada.Fecha)
             RegistroFactura.Fra_Rectificada_Concepto1 = FacturaRectificada.Concepto1
             RegistroFactura.Fra_Rectificada_Concepto2 = FacturaRectificada.Concepto2
             RegistroFactura.Fra_Rectificada_Concepto3 = FacturaRectificada.Concepto3
@@ -52,7 +52,7 @@ Partial Public Class NativeInvoiceDocument
             RegistroFactura.Fra_Rectidicada_Serie = ""
             RegistroFactura.Fra_Rectificada_NumFactura = 0
             RegistroFactura.Fra_Rectificada_Importe = 0
-            RegistroFactura.Fra_Rectificada_Fecha = SqlHelper.FechaMinima()
+            RegistroFactura.Fra_Rectificada_Fecha = zSQL.FechaMinima()
             RegistroFactura.Fra_Rectificada_Concepto1 = ""
             RegistroFactura.Fra_Rectificada_Concepto2 = ""
             RegistroFactura.Fra_Rectificada_Concepto3 = ""
@@ -499,7 +499,7 @@ Partial Public Class NativeInvoiceDocument
             End If
 
 
-            SqlHelper.FechaMinima()
+            zSQL.FechaMinima()
 
             Dim lf As FacturasVenta_VtoRow
 
@@ -515,7 +515,7 @@ Partial Public Class NativeInvoiceDocument
                     ' A fixed date replaces the due date, and the day count is then added to
                     ' whichever date results. Example: 10 Aug in period 1, with a fixed date of 1
                     ' Sep and 5 days, becomes 6 Sep.
-                    If Oficar.Datos.Fecha_Vto_Vacaciones1 > SqlHelper.FechaMinima() Then
+                    If Oficar.Datos.Fecha_Vto_Vacaciones1 > zSQL.FechaMinima() Then
                         _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones1
                     End If
                     If Oficar.Datos.Dias_Vto_Vacaciones1 > 0 Then
@@ -524,7 +524,7 @@ Partial Public Class NativeInvoiceDocument
                 Else
                     If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones2 AndAlso
                         _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones2 Then
-                        If Oficar.Datos.Fecha_Vto_Vacaciones2 > SqlHelper.FechaMinima() Then
+                        If Oficar.Datos.Fecha_Vto_Vacaciones2 > zSQL.FechaMinima() Then
                             _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones2
                         End If
                         If Oficar.Datos.Dias_Vto_Vacaciones2 > 0 Then
@@ -533,7 +533,7 @@ Partial Public Class NativeInvoiceDocument
                     Else
                         If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones3 AndAlso
                             _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones3 Then
-                            If Oficar.Datos.Fecha_Vto_Vacaciones3 > SqlHelper.FechaMinima() Then
+                            If Oficar.Datos.Fecha_Vto_Vacaciones3 > zSQL.FechaMinima() Then
                                 _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones3
                             End If
                             If Oficar.Datos.Dias_Vto_Vacaciones3 > 0 Then
@@ -542,7 +542,7 @@ Partial Public Class NativeInvoiceDocument
                         Else
                             If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones4 AndAlso
                                 _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones4 Then
-                                If Oficar.Datos.Fecha_Vto_Vacaciones4 > SqlHelper.FechaMinima() Then
+                                If Oficar.Datos.Fecha_Vto_Vacaciones4 > zSQL.FechaMinima() Then
                                     _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones4
                                 End If
                                 If Oficar.Datos.Dias_Vto_Vacaciones4 > 0 Then
@@ -575,7 +575,7 @@ Partial Public Class NativeInvoiceDocument
                 lf.Num_Remesa = 0
                 lf.Pagado = False
                 lf.Codigo_Cliente = RegistroFactura.Codigo_Cliente
-                lf.Fecha_Pago = SqlHelper.FechaMinima()
+                lf.Fecha_Pago = zSQL.FechaMinima()
                 ' Each installment is flagged as a receipt only when the payment form uses bank
                 ' receipts.
                 lf.Recibo = Oficar2.Datos.Recibo_Bancario

@@ -398,7 +398,7 @@ Partial Public Class Order2
          nuLin.Codigo_IVA = lineaDocu.Iva
          nuLin.IVA = lineaDocu.Porcen_Iva
          nuLin.Empleado = lineaDocu.Empleado_TPV
-         nuLin.Hora = SqlHelper.FechaMinima
+         nuLin.Hora = zSQL.FechaMinima
 
          nuLin.Invitacion = False
          nuLin.Motivo_Invitacion = ""
@@ -1785,8 +1785,8 @@ Partial Public Class Order2
       comanda.mhb.IdMarketplace = documento.guc.IdMarketplace
       comanda.mhb.Market = documento.guc.Market
       comanda.mhb.MarketName = documento.guc.MarketName
-      comanda.mhb.HoraPreparacion = SqlHelper.FechaMinima
-      comanda.mhb.HoraEjecucion = SqlHelper.FechaMinima
+      comanda.mhb.HoraPreparacion = zSQL.FechaMinima
+      comanda.mhb.HoraEjecucion = zSQL.FechaMinima
       comanda.mhb.Estado = 1
       comanda.mhb.CodigoInformativo = documento.guc.CodigoInformativo
       comanda.mhb.ComandaFacturada_Weblink = False
@@ -2496,8 +2496,8 @@ Partial Public Class Order2
       comanda.mhb.IdMarketplace = ""
       comanda.mhb.Market = 0
       comanda.mhb.MarketName = ""
-      comanda.mhb.HoraPreparacion = SqlHelper.FechaMinima
-      comanda.mhb.HoraEjecucion = SqlHelper.FechaMinima
+      comanda.mhb.HoraPreparacion = zSQL.FechaMinima
+      comanda.mhb.HoraEjecucion = zSQL.FechaMinima
       comanda.mhb.Estado = 1
       comanda.mhb.CodigoInformativo = documento.guc.CodigoInformativo
       comanda.mhb.ComandaFacturada_Weblink = False

@@ -1503,7 +1503,7 @@ Partial Public Class OrderEntry
             ' Cashier notices take only payments dated on the session date, and skip gift and
             ' personal orders.
             If Not pDocVenta.Item2.Cabecera.Regalo AndAlso Not pDocVenta.Item2.Cabecera.Personal Then
-                CashierNotices.RegistrarPagos(CType(pDocVenta.Item2.Lin(8).Select(String.Format("Fecha_Pago = {0}", CapaUtil.SqlHelper.FechaMem(_sessionDate))),
+                CashierNotices.RegistrarPagos(CType(pDocVenta.Item2.Lin(8).Select(String.Format("Fecha_Pago = {0}", CapaUtil.zSQL.FechaMem(_sessionDate))),
                                                     DsDocumentos.Documentos_PagosRow()),
                                               _configuration.ObtenerFormasPagoAviso(), False)
             End If

@@ -661,8 +661,8 @@ Partial Public Class OrderEntry
         ApplyExternalPayments(pagosExternos)
 
         ' Only payments whose Fecha_Pago equals the session date reach the cashier notices.
-        CashierNotices.pqz(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", SqlHelper.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), True)
-        CashierNotices.pqw(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", SqlHelper.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), False)
+        CashierNotices.pqz(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), True)
+        CashierNotices.pqw(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), False)
 
         RefreshScreen()
 

@@ -261,7 +261,7 @@ Partial Public Class OrderEntry
         If TerminalNumber < 0 Then
             TerminalNumber = nTerminal
         End If
-        If _sessionDate <= SqlHelper.FechaMinima() Then
+        If _sessionDate <= zSQL.FechaMinima() Then
             _sessionDate = dFecha
         End If
         If TerminalId < 0 Then
@@ -295,13 +295,13 @@ Partial Public Class OrderEntry
         ' A missing date or TerminalId is read through CashClosing.ytp. The date is filled only if
         ' still unset, but TerminalId is always overwritten here, and the value read must lie
         ' between 1 and 5.
-        If _sessionDate <= SqlHelper.FechaMinima() OrElse TerminalId < 0 Then
+        If _sessionDate <= zSQL.FechaMinima() OrElse TerminalId < 0 Then
             If Not CashClosing.ytp(TerminalNumber, dFechaCierre, nTurnoCierre) Then
                 HasError = True
                 ErrorMessage = String.Format(Traducs.Traducs.Traduc(9058), TerminalNumber)
                 Return
             End If
-            If _sessionDate <= SqlHelper.FechaMinima() Then
+            If _sessionDate <= zSQL.FechaMinima() Then
                 _sessionDate = dFechaCierre
             End If
             If nTurnoCierre < 1 OrElse nTurnoCierre > 5 Then

@@ -110,9 +110,9 @@ Partial Public Class OrderEntry
 
             If Documento.IsEnabled Then
 
-                ' SqlHelper.FechaMinima marks a document with no due date, so it never counts as
+                ' zSQL.FechaMinima marks a document with no due date, so it never counts as
                 ' past.
-                If Documento.DueDate < _sessionDate AndAlso Documento.DueDate <> SqlHelper.FechaMinima Then
+                If Documento.DueDate < _sessionDate AndAlso Documento.DueDate <> zSQL.FechaMinima Then
                     ' A strict call always rejects a past date. Otherwise it is rejected only when
                     ' BlockPastDates is on.
                     If aFechaEstricta Then

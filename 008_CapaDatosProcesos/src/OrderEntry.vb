@@ -36,7 +36,7 @@ Partial Public Class OrderEntry
     Private Const DemoSeriesFSUS As String = "#FSUSTPVDEMO"
     Private Const DemoSeriesFA As String = "#FATPVDEMO"
 
-    Private _helper As alb
+    Private _helper As Object
     Private ConfigContext As TerminalSeriesCatalog
 
     ''' <summary>

@@ -177,7 +177,7 @@ Partial Public Class PackageImporter
             Dim vfiltTrmn As String = String.Format("Terminal = {0}", vTerminalstx)
             ' vfiltTrmn filters by terminal only, while vFiltDiariox also filters by the package
             ' date window. For example, terminal 3 gives "Terminal = 3".
-            Dim vFiltDiariox As String = String.Format("Terminal = {0} AND {1}", vTerminalstx, SqlHelper.FechaEntre("Fecha", fechaini, fechafin))
+            Dim vFiltDiariox As String = String.Format("Terminal = {0} AND {1}", vTerminalstx, zSQL.FechaEntre("Fecha", fechaini, fechafin))
 
             ' 0- Tablas de caja: Caja_Arqueo, Caja_Lineas, Caja_SubLineas, Caja_LineasArqueo
             zResultadoImportacion = akoy(objDataSetDiasOperativa, objList_Tablas_Doc, vFiltDiariox, vfiltTrmn)
@@ -238,7 +238,7 @@ Partial Public Class PackageImporter
                         For Each vdrPreg As DataRow In dtactpreg1.Select
 
                             '####################################################### RESOLVER ALMACEN Y COSTE
-                            blasystable = String.Format("Fecha={0}  AND Terminal={1} AND Cod_Articulo={2} AND Linea={3}", SqlHelper.FechaMem(CDate(vdrPreg(0))), vdrPreg("Terminal").ToString, vdrPreg("Cod_Articulo").ToString, vdrPreg("Linea").ToString)
+                            blasystable = String.Format("Fecha={0}  AND Terminal={1} AND Cod_Articulo={2} AND Linea={3}", zSQL.FechaMem(CDate(vdrPreg(0))), vdrPreg("Terminal").ToString, vdrPreg("Cod_Articulo").ToString, vdrPreg("Linea").ToString)
                             If i = 2 Then blasystable &= String.Format(" AND Sublinea={0}", vdrPreg("Sublinea").ToString)
 
                             Dim vmCampArtic As String = "Cod_Articulo"
@@ -376,7 +376,7 @@ Partial Public Class PackageImporter
             If vModusDelete.Length > 0 Then
                 Dim dateI As Date = CType(vModusDelete(0), CapaDatosProcesos.DsControlFiscal.ControlFiscal_ResultadoFirmaRow).Fecha
                 Dim dateF As Date = CType(vModusDelete(vModusDelete.Length - 1), CapaDatosProcesos.DsControlFiscal.ControlFiscal_ResultadoFirmaRow).Fecha
-                Call akoz(objDataSetDiasOperativa, "ControlFiscal_ResultadoFirma", SqlHelper.FechaEntre("Fecha", dateI, dateF), "")
+                Call akoz(objDataSetDiasOperativa, "ControlFiscal_ResultadoFirma", zSQL.FechaEntre("Fecha", dateI, dateF), "")
                 objDataSetDiasOperativa.Tables("ControlFiscal_ResultadoFirma").Clear()
             End If
 
@@ -396,7 +396,7 @@ Partial Public Class PackageImporter
                 'Cargamos el rango a borrar
                 Dim vdacfcore_1 As zTableAdapter = aknt()
                 Dim vdtcfcore_1 As New CapaDatos.DsControlFiscalCore.CFCoreTaxRegistryDataTable
-                vdacfcore_1.Fill(vdtcfcore_1, "*", "CFCoreTaxRegistry", SqlHelper.FechaEntre("GenerationDateTime", dateI, dateF))
+                vdacfcore_1.Fill(vdtcfcore_1, "*", "CFCoreTaxRegistry", zSQL.FechaEntre("GenerationDateTime", dateI, dateF))
                 Dim vListBorrableCfCore_1 As New List(Of DataRow)
                 ' A package row that matches a stored row on series, number and seller NIF is
                 ' paired with it through CopiaDataRow. It is then taken out of vdtRegistro, so the
@@ -473,7 +473,7 @@ Partial Public Class PackageImporter
                 'Cargamos el rango a borrar
                 Dim vdacfcore_1 As zTableAdapter = aknt()
                 Dim vdtcfcore_1 As New CapaDatos.DsControlFiscalCore.CFCoreTaxEventRegistryDataTable
-                vdacfcore_1.Fill(vdtcfcore_1, "*", "CFCoreTaxEventRegistry", SqlHelper.FechaEntre("GenerationDateTime", dateI, dateF))
+                vdacfcore_1.Fill(vdtcfcore_1, "*", "CFCoreTaxEventRegistry", zSQL.FechaEntre("GenerationDateTime", dateI, dateF))
                 Dim vListBorrableCfCore_1 As New List(Of DataRow)
                 For Each vrowToBorrar As CapaDatos.DsControlFiscalCore.CFCoreTaxEventRegistryRow In vdtEventos.Select
                     Dim vmrowResultcfc As DataRow() =
@@ -757,12 +757,12 @@ Partial Public Class PackageImporter
                 vmselectdate = CDate(linea.Item(0))
 
                 'Ya existe grabado en Plataforma: no grabamos la cabecera del paquete y renumeramos sus lineas.
-                If vdsAPV(0).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate)).Length > 0 Then
+                If vdsAPV(0).Select("Fecha=" & zSQL.FechaMem(vmselectdate)).Length > 0 Then
                     ' Removing rows inside this loop is allowed because Select returns a separate
                     ' array.
                     dsRell(0).Rows.Remove(linea)
                     'Hay que saber el número más grande
-                    For Each vdrTitnLineas As DataRow In vdsAPV(1).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate))
+                    For Each vdrTitnLineas As DataRow In vdsAPV(1).Select("Fecha=" & zSQL.FechaMem(vmselectdate))
                         vmCLinenum = CInt(vdrTitnLineas.Item("Linea"))
                         If vmCLinenum > vmmaxnumLinia Then vmmaxnumLinia = vmCLinenum
                     Next
@@ -772,13 +772,13 @@ Partial Public Class PackageImporter
                             ' Sublines and TyC rows are renumbered only when the platform already
                             ' holds sublines for that date. Sublinea numbers run across the whole
                             ' date, not per line.
-                            If vdsAPV(2).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate)).Length > 0 Then
-                                For Each vdrTitnSubls As DataRow In vdsAPV(2).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate))
+                            If vdsAPV(2).Select("Fecha=" & zSQL.FechaMem(vmselectdate)).Length > 0 Then
+                                For Each vdrTitnSubls As DataRow In vdsAPV(2).Select("Fecha=" & zSQL.FechaMem(vmselectdate))
                                     vmCSublnum = CInt(vdrTitnSubls.Item("Sublinea"))
                                     If vmCSublnum > vmmaxnumSblnea Then vmmaxnumSblnea = vmCSublnum
                                 Next
 
-                                For Each sublinea As DataRow In dsRell(2).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate) & " AND Linea=" & CStr(dsRell(1).Rows(i2).Item("Linea")))
+                                For Each sublinea As DataRow In dsRell(2).Select("Fecha=" & zSQL.FechaMem(vmselectdate) & " AND Linea=" & CStr(dsRell(1).Rows(i2).Item("Linea")))
                                     vmmaxnumSblnea += 1
                                     ' Sublines get the renumbered line and the next Sublinea after
                                     ' the highest stored for the date. For example, a stored
@@ -787,12 +787,12 @@ Partial Public Class PackageImporter
                                     sublinea.Item("Sublinea") = vmmaxnumSblnea
                                 Next
                                 If AppConfiguration.IsPackageFeatureEnabled() = True Then
-                                    For Each vdrTr As DataRow In vdsAPV(3).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate))
+                                    For Each vdrTr As DataRow In vdsAPV(3).Select("Fecha=" & zSQL.FechaMem(vmselectdate))
                                         vmmaxnumeroFirmTyC = CInt(vdrTr.Item("Linea"))
                                         If vmmaxnumeroFirmTyC > vmmaxnumTyC Then vmmaxnumTyC = vmmaxnumeroFirmTyC
                                     Next
 
-                                    For Each vdrTirg As DataRow In dsRell(3).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate) & " AND Linea=" & CStr(dsRell(1).Rows(i2).Item("Linea")))
+                                    For Each vdrTirg As DataRow In dsRell(3).Select("Fecha=" & zSQL.FechaMem(vmselectdate) & " AND Linea=" & CStr(dsRell(1).Rows(i2).Item("Linea")))
                                         vmmaxnumTyC += 1
                                         ' TyC rows only get a new Linea, following the highest TyC
                                         ' Linea stored for the date.
@@ -908,35 +908,35 @@ Partial Public Class PackageImporter
                 vmselectdate = CDate(linea.Item(0))
 
                 'Ya existe grabado en Plataforma: no grabamos la cabecera del paquete y renumeramos sus lineas.
-                If vdsAPV(0).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate)).Length > 0 Then
+                If vdsAPV(0).Select("Fecha=" & zSQL.FechaMem(vmselectdate)).Length > 0 Then
                     dsRell(0).Rows.Remove(linea)
                     'Hay que saber el número más grande
-                    For Each vdrTitnLineas As DataRow In vdsAPV(1).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate))
+                    For Each vdrTitnLineas As DataRow In vdsAPV(1).Select("Fecha=" & zSQL.FechaMem(vmselectdate))
                         vmCLinenum = CInt(vdrTitnLineas.Item("Linea"))
                         If vmCLinenum > vmmaxnumLinia Then vmmaxnumLinia = vmCLinenum
                     Next
                     For i2 As Integer = 0 To dsRell(1).Rows.Count - 1
                         If CDate(dsRell(1).Rows(i2).Item("Fecha")) = vmselectdate Then
                             vmmaxnumLinia += 1
-                            If vdsAPV(2).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate)).Length > 0 Then
-                                For Each vdrTitnSubls As DataRow In vdsAPV(2).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate))
+                            If vdsAPV(2).Select("Fecha=" & zSQL.FechaMem(vmselectdate)).Length > 0 Then
+                                For Each vdrTitnSubls As DataRow In vdsAPV(2).Select("Fecha=" & zSQL.FechaMem(vmselectdate))
                                     vmCSublnum = CInt(vdrTitnSubls.Item("Sublinea"))
                                     If vmCSublnum > vmmaxnumSblnea Then vmmaxnumSblnea = vmCSublnum
                                 Next
 
-                                For Each sublinea As DataRow In dsRell(2).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate) & " AND Linea=" & CStr(dsRell(1).Rows(i2).Item("Linea")))
+                                For Each sublinea As DataRow In dsRell(2).Select("Fecha=" & zSQL.FechaMem(vmselectdate) & " AND Linea=" & CStr(dsRell(1).Rows(i2).Item("Linea")))
                                     vmmaxnumSblnea += 1
                                     sublinea.Item("Linea") = vmmaxnumLinia
                                     sublinea.Item("Sublinea") = vmmaxnumSblnea
                                 Next
 
                                 If AppConfiguration.IsPackageFeatureEnabled() = True Then
-                                    For Each vdrTr As DataRow In vdsAPV(3).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate))
+                                    For Each vdrTr As DataRow In vdsAPV(3).Select("Fecha=" & zSQL.FechaMem(vmselectdate))
                                         vmmaxnumeroFirmTyC = CInt(vdrTr.Item("Linea"))
                                         If vmmaxnumeroFirmTyC > vmmaxnumTyC Then vmmaxnumTyC = vmmaxnumeroFirmTyC
                                     Next
 
-                                    For Each vdrTirg As DataRow In dsRell(3).Select("Fecha=" & SqlHelper.FechaMem(vmselectdate) & " AND Linea=" & CStr(dsRell(1).Rows(i2).Item("Linea")))
+                                    For Each vdrTirg As DataRow In dsRell(3).Select("Fecha=" & zSQL.FechaMem(vmselectdate) & " AND Linea=" & CStr(dsRell(1).Rows(i2).Item("Linea")))
                                         vmmaxnumTyC += 1
                                         vdrTirg.Item("Linea") = vmmaxnumTyC
                                     Next
@@ -1228,7 +1228,7 @@ Partial Public Class PackageImporter
                                 drArtic("Uds_Compra") = 0 : drArtic("Importe_Compra") = 0
                                 drArtic("PMC") = 0 : drArtic("UPC") = 0
                                 drArtic("Total_Escandallo_A_PMC") = 0 : drArtic("Total_Escandallo_A_UPC") = 0
-                                drArtic("UltimaFechaUPC") = SqlHelper.FechaMinima
+                                drArtic("UltimaFechaUPC") = zSQL.FechaMinima
                             End If
                         Next
                     End If

@@ -135,7 +135,7 @@ Partial Public Class PaymentMethodListing
 
                 For xForma As Integer = 1 To 99
                     If FpImporte(xForma) > 0 Then
-                        azbj.axfs(xForma, SqlHelper.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
+                        azbj.axfs(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
                     End If
                 Next
 
@@ -144,7 +144,7 @@ Partial Public Class PaymentMethodListing
                 ' outside the 1 to 99 method range, so it cannot collide with a real method.
                 If SumVentas <> xVentas Then
                     Dim Diferencia As Decimal = xVentas - SumVentas
-                    azbj.axfs(100, SqlHelper.FechaMinima, 0, Diferencia, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", xEmpAct)
+                    azbj.axfs(100, zSQL.FechaMinima, 0, Diferencia, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", xEmpAct)
                 End If
 
                 ' All accumulators are cleared before the next employee. Otherwise that employee's
@@ -183,7 +183,7 @@ Partial Public Class PaymentMethodListing
 
         For xForma As Integer = 1 To 99
             If FpImporte(xForma) > 0 Then
-                azbj.axfs(xForma, SqlHelper.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
+                azbj.axfs(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
             End If
         Next
 

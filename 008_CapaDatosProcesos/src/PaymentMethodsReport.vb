@@ -62,12 +62,12 @@ Partial Class SalesReports
             Next
 
             ' The minimum date marks that no payment date has been read yet.
-            fecha_ant = SqlHelper.FechaMinima
+            fecha_ant = zSQL.FechaMinima
 
             ' Rows are sorted by date. When the date changes, the totals of the previous date are
             ' written as one row and then cleared.
             For Each Fila_Formas_Pago_Nuevo In Tabla_Formas_Pago_Nuevo.Select("", "Fecha_Pago,Forma_Pago")
-                If Fila_Formas_Pago_Nuevo.Fecha_Pago <> fecha_ant And fecha_ant <> SqlHelper.FechaMinima Then
+                If Fila_Formas_Pago_Nuevo.Fecha_Pago <> fecha_ant And fecha_ant <> zSQL.FechaMinima Then
                     veces = veces + 1
                     ' Argument order matters: amounts 1–10, codes 1–6, amounts 11–12, codes 7–9,
                     ' nine blank texts, codes 10–12. The first argument is a running row number.
@@ -87,7 +87,7 @@ Partial Class SalesReports
             Next
             ' Writes the last date, which the loop never flushes. With no payments the marker is
             ' unchanged and no row is added.
-            If fecha_ant <> SqlHelper.FechaMinima Then
+            If fecha_ant <> zSQL.FechaMinima Then
                 veces = veces + 1
                 dt_Formas_Pago.AddGeneral1Row(veces, fecha_ant, Importe_Por_Forma_Pago(1), Importe_Por_Forma_Pago(2), Importe_Por_Forma_Pago(3), Importe_Por_Forma_Pago(4), Importe_Por_Forma_Pago(5), Importe_Por_Forma_Pago(6), Importe_Por_Forma_Pago(7), Importe_Por_Forma_Pago(8), Importe_Por_Forma_Pago(9), Importe_Por_Forma_Pago(10), formas_grupal(1), formas_grupal(2), formas_grupal(3), formas_grupal(4), formas_grupal(5), formas_grupal(6), Importe_Por_Forma_Pago(11), Importe_Por_Forma_Pago(12), formas_grupal(7), formas_grupal(8), formas_grupal(9), "", "", "", "", "", "", "", "", "", formas_grupal(10), formas_grupal(11), formas_grupal(12), 0, 0)
             End If

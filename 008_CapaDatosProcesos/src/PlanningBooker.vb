@@ -45,7 +45,7 @@ Partial Public Class PlanningBooker
 
             ' The old appointment must match start, end and employee-service line exactly. If it
             ' does not, the caller's view is stale and is told to reload.
-            Dim lWhereServicioEmpleado As String = $"{lDts.Planning_Cita.FechaColumn.ColumnName} = {CapaUtil.SqlHelper.FechaMem(pdtFecha)} AND {lDts.Planning_Cita.CodPlanningColumn.ColumnName} = {plngCodPlanning} AND {lDts.Planning_Cita.LinHorarioColumn.ColumnName} = {lCoord.Item2} AND {lDts.Planning_Cita.LinHorarioFinColumn.ColumnName} = {lCoordFin.Item2} AND {lDts.Planning_Cita.LinServicioEmpleadoColumn.ColumnName} = {lCoord.Item1}"
+            Dim lWhereServicioEmpleado As String = $"{lDts.Planning_Cita.FechaColumn.ColumnName} = {CapaUtil.zSQL.FechaMem(pdtFecha)} AND {lDts.Planning_Cita.CodPlanningColumn.ColumnName} = {plngCodPlanning} AND {lDts.Planning_Cita.LinHorarioColumn.ColumnName} = {lCoord.Item2} AND {lDts.Planning_Cita.LinHorarioFinColumn.ColumnName} = {lCoordFin.Item2} AND {lDts.Planning_Cita.LinServicioEmpleadoColumn.ColumnName} = {lCoord.Item1}"
             Dim lRows As DataRow() = lDts.Planning_Cita.Select(lWhereServicioEmpleado)
             If lRows Is Nothing OrElse lRows.Count < 1 Then
 
@@ -57,7 +57,7 @@ Partial Public Class PlanningBooker
             End If
 
 
-            Dim lWhereServicioEmpleadoNew As String = $"{lDts.Planning_Cita.FechaColumn.ColumnName} = {SqlHelper.FechaMem(pdtFecha)} AND {lDts.Planning_Cita.CodPlanningColumn.ColumnName} = {plngCodPlanning} AND {lDts.Planning_Cita.LinServicioEmpleadoColumn.ColumnName} = {pwcService.NewColumn}"
+            Dim lWhereServicioEmpleadoNew As String = $"{lDts.Planning_Cita.FechaColumn.ColumnName} = {zSQL.FechaMem(pdtFecha)} AND {lDts.Planning_Cita.CodPlanningColumn.ColumnName} = {plngCodPlanning} AND {lDts.Planning_Cita.LinServicioEmpleadoColumn.ColumnName} = {pwcService.NewColumn}"
             Dim lRowsServiciosEmpleadoNew As DsPlanning.Planning_CitaRow() = CType(lDts.Planning_Cita.Select(lWhereServicioEmpleadoNew), DsPlanning.Planning_CitaRow())
             Dim lRowServicioEmpleadoNew As DsPlanning.Planning_CitaRow = zFindLocked_Planning_Cita(lRowsServiciosEmpleadoNew, lCoordNew.Item1, lCoordNew.Item2, lCoordFinNew.Item2)
             ' A row found at the target counts as a conflict only when it is not the appointment
@@ -113,7 +113,7 @@ Partial Public Class PlanningBooker
             'Borramos los articulos que pueda haber en la linea anterior
             Dim nec As Boolean = lCoord.Item2 <> lCoordNew.Item2 OrElse lCoordFin.Item2 <> lCoordFinNew.Item2 OrElse lCoord.Item1 <> lCoordNew.Item1 OrElse (lCoordFin.Item1 <> lCoordNew.Item1)
 
-            Dim lWhere As String = $"{lDts.Planning_Cita_Articulo.FechaColumn.ColumnName} = {CapaUtil.SqlHelper.FechaMem(pdtFecha)} AND {lDts.Planning_Cita_Articulo.CodPlanningColumn.ColumnName} = {plngCodPlanning} AND {lDts.Planning_Cita_Articulo.LinHorarioColumn.ColumnName} = {lCoord.Item2} AND {lDts.Planning_Cita_Articulo.LinServicioEmpleadoColumn.ColumnName} = {lCoord.Item1}"
+            Dim lWhere As String = $"{lDts.Planning_Cita_Articulo.FechaColumn.ColumnName} = {CapaUtil.zSQL.FechaMem(pdtFecha)} AND {lDts.Planning_Cita_Articulo.CodPlanningColumn.ColumnName} = {plngCodPlanning} AND {lDts.Planning_Cita_Articulo.LinHorarioColumn.ColumnName} = {lCoord.Item2} AND {lDts.Planning_Cita_Articulo.LinServicioEmpleadoColumn.ColumnName} = {lCoord.Item1}"
 
             Dim lArticleRows As DataRow()
 

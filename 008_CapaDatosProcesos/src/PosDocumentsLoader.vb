@@ -100,10 +100,10 @@ Partial Public Class PosDocumentsLoader
             If drCa.Base5 <> 0 Then pos.VAT.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentVAT With {.[Percentage] = drCa.IVA5, .Base = drCa.Base5, .Amount = drCa.Importe_IVA5})
 
             Dim iFilaPago As Integer
-            ' Payments belong to the header by Serie, quoted through SqlHelper.Cadena, and by
+            ' Payments belong to the header by Serie, quoted through zSQL.Cadena, and by
             ' Numero. The same filter is rerun to fetch each row by index.
-            For iFilaPago = 0 To _body.bdjr.Documentos_Pagos.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.SqlHelper.Cadena(drCa.Serie), drCa.Numero)).Length - 1
-                Dim drPago As DsDocumentos.Documentos_PagosRow = _body.bdjr.Documentos_Pagos.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.SqlHelper.Cadena(drCa.Serie), drCa.Numero))(iFilaPago)
+            For iFilaPago = 0 To _body.bdjr.Documentos_Pagos.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero)).Length - 1
+                Dim drPago As DsDocumentos.Documentos_PagosRow = _body.bdjr.Documentos_Pagos.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero))(iFilaPago)
                 pos.Payments.Add(New WebLink_ComandosEncriptados_InOut.POSDocumentPayment() With {
                                  .TenderId = drPago.Forma_Pago,
                                  .TenderName = If(_body.bdjq.Any(Function(n) n.Id = drPago.Forma_Pago), _body.bdjq.Find(Function(n) n.Id = drPago.Forma_Pago).Name, ""),
@@ -113,8 +113,8 @@ Partial Public Class PosDocumentsLoader
             Next
 
             Dim iFilaLinea As Integer
-            For iFilaLinea = 0 To _body.bdjr.Documentos_Lineas.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.SqlHelper.Cadena(drCa.Serie), drCa.Numero)).Length - 1
-                Dim drLinea As DsDocumentos.Documentos_LineasRow = _body.bdjr.Documentos_Lineas.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.SqlHelper.Cadena(drCa.Serie), drCa.Numero))(iFilaLinea)
+            For iFilaLinea = 0 To _body.bdjr.Documentos_Lineas.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero)).Length - 1
+                Dim drLinea As DsDocumentos.Documentos_LineasRow = _body.bdjr.Documentos_Lineas.Select(String.Format("Serie = {0} AND Numero = {1}", CapaUtil.zSQL.Cadena(drCa.Serie), drCa.Numero))(iFilaLinea)
                 Dim item As New WebLink_ComandosEncriptados_InOut.POSDocumentItem With {
                     .Description = drLinea.Descripcion,
                     .Units = drLinea.Unidades,
@@ -140,7 +140,7 @@ Partial Public Class PosDocumentsLoader
                 If drCa.Tipo = 4 Then
 
                     'Search the external sublines
-                    search = $"CodSerie = {SqlHelper.Cadena(drCa.Serie)} and CodNumero = {drCa.Numero} "
+                    search = $"CodSerie = {zSQL.Cadena(drCa.Serie)} and CodNumero = {drCa.Numero} "
 
                     Dim rows As DataRow() = _body.bdjr.SubLineasAlbaran.Select(search)
 
@@ -161,7 +161,7 @@ Partial Public Class PosDocumentsLoader
                         item.Subitems.Add(subitem)
 
                         'Search the internal sublines
-                        search = $"Serie = {SqlHelper.Cadena(oSubline.Serie)} and  Numero = {oSubline.Numero} and Linea_Documentos = {oSubline.Linea}"
+                        search = $"Serie = {zSQL.Cadena(oSubline.Serie)} and  Numero = {oSubline.Numero} and Linea_Documentos = {oSubline.Linea}"
 
                         ' The subline's list is created here, before any nested row is added to
                         ' it.
@@ -247,7 +247,7 @@ Partial Public Class PosDocumentsLoader
 
                     ' Other document types link sub-items to this line through Linea_Documentos,
                     ' giving a single nested level.
-                    search = $"Serie = {SqlHelper.Cadena(drCa.Serie)} and Numero = {drCa.Numero} and Linea_Documentos = {drLinea.Linea}"
+                    search = $"Serie = {zSQL.Cadena(drCa.Serie)} and Numero = {drCa.Numero} and Linea_Documentos = {drLinea.Linea}"
 
                     item.Subitems = New List(Of WebLink_ComandosEncriptados_InOut.POSDocumentItem)
                     ' Price and Total are the menu row's Suplemento, as in the type 4 branch.

@@ -54,7 +54,7 @@ Public Class PosExportWriter
             fechaGrab = dFechaI0
             aAux = 0
             Do Until fechaGrab > dFechaF0
-                expresion = "Fecha = " & SqlHelper.FechaMem(fechaGrab) & _
+                expresion = "Fecha = " & zSQL.FechaMem(fechaGrab) & _
                     " AND Terminal = " & codigoTerm0.ToString
                 dtAreasVtasHoras_filtrado = _
                    zDatos.CrearTablaEdicion(dtAreasVtasHoras, expresion, "Hora")
@@ -356,7 +356,7 @@ Public Class PosExportWriter
             codigoTerm0 = fila.Item("Codigo").ToString
             fechaGrab = dFechaI0
             Do Until fechaGrab > dFechaF0
-                expresion = "Fecha = " & SqlHelper.FechaMem(fechaGrab) & _
+                expresion = "Fecha = " & zSQL.FechaMem(fechaGrab) & _
                 " AND Terminal = " & codigoTerm0.ToString
                 dtAreasVtas_filtrado = _
                    zDatos.CrearTablaEdicion(dtAreasVtas, expresion, "")
@@ -525,7 +525,7 @@ Public Class PosExportWriter
             codigoTerm0 = filaTerminal.Item("Codigo").ToString
             fechaGrab = dFechaI0
             Do Until fechaGrab > dFechaF0
-                expresion = "Fecha = " & SqlHelper.FechaMem(fechaGrab) & _
+                expresion = "Fecha = " & zSQL.FechaMem(fechaGrab) & _
                " AND Terminal = " & codigoTerm0.ToString
                 dtVentas_filtrado = zDatos.CrearTablaEdicion(dtVentas, expresion, "PLU")
                 dtVentas2_filtrado = zDatos.CrearTablaEdicion(dtVentasInvi_Pers, expresion, "PLU")

@@ -172,7 +172,7 @@ Partial Public Class SalesReports3
                     ' The values must land where the lookup above and the print loop read them:
                     ' Numerico1 holds the PLU, Numerico2 the units, Numerico3 the amount,
                     ' NumericoInt1 the mapped kind and Cadena1 the description.
-                    DtGeneralProductos.AddGeneralRow(New Decimal(PLUConTotal), SqlHelper.FechaMinima, PLU, DrProductosServicios.Unidades, Bc, 0, 0, 0, 0, 0, 0, 0, VarProdServ_Ins, 0, 0, 0, 0, DrProductosServicios.Descripcion, "", " ", " ", " ", " ", " ", " ", " ", " ")
+                    DtGeneralProductos.AddGeneralRow(New Decimal(PLUConTotal), zSQL.FechaMinima, PLU, DrProductosServicios.Unidades, Bc, 0, 0, 0, 0, 0, 0, 0, VarProdServ_Ins, 0, 0, 0, 0, DrProductosServicios.Descripcion, "", " ", " ", " ", " ", " ", " ", " ", " ")
 
                 End If
 

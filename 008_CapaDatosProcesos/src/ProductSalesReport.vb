@@ -307,7 +307,7 @@ R3:
 			vNumLin += 1
 			' R3 is the first pass to write rows, so it creates one per PLU without looking for an
 			' existing row.
-			DtInfDos.CrearDatoLin(vNumLin, SqlHelper.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+			DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			Tot_Uni = 0
 			Tot_Imp = 0
 		Next
@@ -426,7 +426,7 @@ R5:
 
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, SqlHelper.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(CVPLU), 0, 0, 0, Des_Det(CVPLU), "", "", 0)
+				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(CVPLU), 0, 0, 0, Des_Det(CVPLU), "", "", 0)
 			End If
 
 
@@ -479,7 +479,7 @@ R7:
 			Next
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, SqlHelper.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0
@@ -530,7 +530,7 @@ RVarios2:
 
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, SqlHelper.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0
@@ -577,7 +577,7 @@ R8:
 			Next
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, SqlHelper.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0
@@ -624,7 +624,7 @@ R9:
 			Next
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, SqlHelper.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0
@@ -674,7 +674,7 @@ R10:
 			Next
 			If Grabado = False Then
 				vNumLin += 1
-				DtInfDos.CrearDatoLin(vNumLin, SqlHelper.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
+				DtInfDos.CrearDatoLin(vNumLin, zSQL.FechaMinima, Tot_Uni, Tot_Imp, Num_Det(vtemp), 0, 0, 0, Des_Det(vtemp), "", "", 0)
 			End If
 
 			Tot_Uni = 0

@@ -214,7 +214,7 @@ Public Class RegularizationsCommand
 
 
         'if the Reg_Date field is not a date contained within the range between the minimum and maximum SQL server date, send an error message.
-        If pInputParam.DateReg < SqlHelper.FechaMinima OrElse pInputParam.DateReg > SqlHelper.FechaMaxima Then
+        If pInputParam.DateReg < CapaUtil.zSQL.FechaMinima OrElse pInputParam.DateReg > CapaUtil.zSQL.FechaMaxima Then
             ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201611, Traducs.Traducs.Traduc(16264))
             Exit Sub
         End If

@@ -213,10 +213,10 @@ Partial Public Class ReportBuilder
                     ' Grouping "T" ignores the shift, so every shift of that terminal on that date
                     ' is included. Lines with concept 999 are left out in both branches.
                     condiciones(indice) = "(Terminal = " & CDec(fila("Terminal")) & " AND " &
-                        CapaUtil.SqlHelper.IntervaloFechasIncluye("Fecha", "Fecha", CDate(fila("Fecha"))) & " AND Num_Concepto <> 999)"
+                        CapaUtil.zSQL.IntervaloFechasIncluye("Fecha", "Fecha", CDate(fila("Fecha"))) & " AND Num_Concepto <> 999)"
                 Else
                     condiciones(indice) = "(Terminal = " & CDec(fila("Terminal")) & " AND Turno = " & CDec(fila("Turno_Activo")) & " AND " &
-                        CapaUtil.SqlHelper.IntervaloFechasIncluye("Fecha", "Fecha", CDate(fila("Fecha"))) & " AND Num_Concepto <> 999)"
+                        CapaUtil.zSQL.IntervaloFechasIncluye("Fecha", "Fecha", CDate(fila("Fecha"))) & " AND Num_Concepto <> 999)"
                 End If
 
                 ' Fechas diferentes
@@ -271,7 +271,7 @@ Partial Public Class ReportBuilder
         ' Starts at 1 and requires a positive code, so code 0 never produces a row.
         For n = 1 To 99
             If formasPago(n) > 0 Then
-                tablaFp.axfs(n, CapaUtil.SqlHelper.FechaMinima, formasPago(n), importes(n), 0, 0, 0, 0, descripciones(n), " ", " ", ajuste)
+                tablaFp.axfs(n, CapaUtil.zSQL.FechaMinima, formasPago(n), importes(n), 0, 0, 0, 0, descripciones(n), " ", " ", ajuste)
             End If
         Next
 

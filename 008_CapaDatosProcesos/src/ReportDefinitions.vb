@@ -83,7 +83,7 @@ Public Class ReportDefinitions
         ' Only slots with a non-zero base become VAT rows, numbered 1, 2, 3 in slot order.
         If bases(i2) <> 0 Then
           contador_iva += 1
-          DtIva.AddIva(contador_iva, SqlHelper.FechaMinima(), bases_iva(i2), bases(i2), ivas(i2), 0, 0, 0, " ", " ", " ", 0D)
+          DtIva.AddIva(contador_iva, zSQL.FechaMinima(), bases_iva(i2), bases(i2), ivas(i2), 0, 0, 0, " ", " ", " ", 0D)
         End If
       Next i2
 

@@ -139,11 +139,11 @@ Partial Public Class SalesDataLoader
 
             Dim TotalTerminales = ObtenerSincro().EjecutarEscalarInt("SELECT Count(*) FROM terminales")
             'Filtrado por terminal
-            Dim filtro1 = SqlHelper.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin)
+            Dim filtro1 = CapaUtil.zSQL.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin)
             ' Payments are selected by their own payment date and payment terminal, not by the
             ' document's. A payment in range may therefore belong to a document outside
             ' Documentos_Cabecera.
-            Dim filtro3 = SqlHelper.FechaEntre("Fecha_Pago", Parametros.FechaIni, Parametros.FechaFin)
+            Dim filtro3 = CapaUtil.zSQL.FechaEntre("Fecha_Pago", Parametros.FechaIni, Parametros.FechaFin)
 
             ' Only the counts are compared. When the list holds as many entries as the terminales
             ' table, no terminal condition is added and every terminal's data in the range is
@@ -233,7 +233,7 @@ Partial Public Class SalesDataLoader
             Dim filtroSustitutivas As String, sqlSeriesConSustitutivas As String
             ' The date column is qualified because the same filter is reused on the Cabecera and
             ' Lineas join below, where both tables have a Serie column.
-            filtroSustitutivas = SqlHelper.FechaEntre("FacturasSustitutivas_Cabecera.Fecha", Parametros.FechaIni, Parametros.FechaFin)
+            filtroSustitutivas = CapaUtil.zSQL.FechaEntre("FacturasSustitutivas_Cabecera.Fecha", Parametros.FechaIni, Parametros.FechaFin)
             sqlSeriesConSustitutivas = String.Format("SeriesTpv INNER JOIN (SELECT DISTINCT SeriesTpv.Serie
                              FROM SeriesTPV INNER JOIN FacturasSustitutivas_Cabecera ON seriesTPV.Serie = FacturasSustitutivas_Cabecera.Serie 
                              WHERE {0}) AS seriesConSustitutivas ON SeriesTpv.Serie = seriesConSustitutivas.Serie  ", filtroSustitutivas)
@@ -273,12 +273,12 @@ Partial Public Class SalesDataLoader
                 ' instead.
                 If Not DsSincronizar.Tables.Contains(objdsControlFiscal_ResultadoFirma.TableName) Then
                     ta = ObtenerSincro()
-                    ta.Fill(objdsControlFiscal_ResultadoFirma, "*", "ControlFiscal_ResultadoFirma", SqlHelper.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
+                    ta.Fill(objdsControlFiscal_ResultadoFirma, "*", "ControlFiscal_ResultadoFirma", CapaUtil.zSQL.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
                     DsSincronizar.Tables.Add(objdsControlFiscal_ResultadoFirma)
                 Else
                     Dim Dt = New CapaDatosProcesos.DsControlFiscal.ControlFiscal_ResultadoFirmaDataTable
                     ta = ObtenerSincro()
-                    ta.Fill(Dt, "*", "ControlFiscal_ResultadoFirma", SqlHelper.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
+                    ta.Fill(Dt, "*", "ControlFiscal_ResultadoFirma", CapaUtil.zSQL.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
                     objdsControlFiscal_ResultadoFirma.Merge(Dt)
                 End If
             ElseIf AppSettings._paymentInfo = ItemKind.ControlFiscal_Verifactu Then
@@ -370,7 +370,7 @@ Partial Public Class SalesDataLoader
 
         ' Here the terminal is compared as an unquoted number, and there is always a single
         ' terminal, the default one.
-        filtro1 = String.Format("(Terminal = {0}) AND {1}", CapaUtil.zClsAplicacion.TerminalPorDefecto, SqlHelper.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin))
+        filtro1 = String.Format("(Terminal = {0}) AND {1}", CapaUtil.zClsAplicacion.TerminalPorDefecto, CapaUtil.zSQL.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin))
         Dim SQL = String.Format("SeriesTpv INNER JOIN (SELECT DISTINCT SeriesTpv.Serie
                              FROM SeriesTPV INNER JOIN Documentos_Cabecera ON seriesTPV.Serie = Documentos_Cabecera.Serie 
                              WHERE {0}) AS SeriesConDoc ON SeriesTpv.Serie = SeriesCondoc.Serie  ", filtro1)
@@ -422,7 +422,7 @@ Partial Public Class SalesDataLoader
         ta.Fill(objDsHistoricoTraspasosMesas, "*", "HistoricoTraspasosMesas", filtro1, "", False, True, "")
 
         'Control fiscal
-        ta.Fill(objdsControlFiscal_ResultadoFirma, "*", "ControlFiscal_ResultadoFirma", SqlHelper.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
+        ta.Fill(objdsControlFiscal_ResultadoFirma, "*", "ControlFiscal_ResultadoFirma", CapaUtil.zSQL.FechaEntre("Fecha", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
         ' This Add throws if the table is already in DsSincronizar, so ImportFusion must not run
         ' on a dataset that already holds ControlFiscal_ResultadoFirma.
         DsSincronizar.Tables.Add(objdsControlFiscal_ResultadoFirma)
@@ -431,7 +431,7 @@ Partial Public Class SalesDataLoader
         Mensajes.AnyadirMensaje("Agregando datos Registros Verifactu...")
         ' Unlike ImportSales, registries here are chosen by GenerationDateTime in the date range,
         ' whatever their ExternalSync value.
-        ta.Fill(objDsCFCoreTaxRegistry, "*", "CFCoreTaxRegistry", SqlHelper.FechaEntre("GenerationDateTime", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
+        ta.Fill(objDsCFCoreTaxRegistry, "*", "CFCoreTaxRegistry", CapaUtil.zSQL.FechaEntre("GenerationDateTime", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
         ' The registry and chaining tables are added to the dataset only when at least one
         ' registry exists in the range.
         If objDsCFCoreTaxRegistry.Rows.Count > 0 Then
@@ -459,7 +459,7 @@ Partial Public Class SalesDataLoader
         End If
 
         'Registros de eventos Verifactu
-        ta.Fill(objDsCFCoreTaxEventRegistry, "*", "CFCoreTaxEventRegistry", SqlHelper.FechaEntre("GenerationDateTime", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
+        ta.Fill(objDsCFCoreTaxEventRegistry, "*", "CFCoreTaxEventRegistry", CapaUtil.zSQL.FechaEntre("GenerationDateTime", Parametros.FechaIni, Parametros.FechaFin), "", False, True, "")
         If objDsCFCoreTaxEventRegistry.Rows.Count > 0 Then
             DsSincronizar.Tables.Add(objDsCFCoreTaxEventRegistry)
 
@@ -502,7 +502,7 @@ Partial Public Class SalesDataLoader
         'hay que eliminar las líneas de caja_sbulineas que no están en caja_lineas
         For Each Fila As CapaDatos.DsCaja.Caja_SubLineasRow In objDsCajas_SubLineas.Select
             ' FechaMem formats the date for a DataTable expression, not for SQL.
-            Dim SqlFiltro As String = String.Format("Terminal={0} AND Fecha={1} AND Linea={2}", Fila.Terminal, SqlHelper.FechaMem(Fila.Fecha), Fila.Linea)
+            Dim SqlFiltro As String = String.Format("Terminal={0} AND Fecha={1} AND Linea={2}", Fila.Terminal, CapaUtil.zSQL.FechaMem(Fila.Fecha), Fila.Linea)
             If objDsCajas_Lineas.Select(SqlFiltro).Length <= 0 Then
                 Fila.Delete()
             End If

@@ -536,7 +536,7 @@ Partial Public Class SalesNoteMaintenance
 
             ' When an existing maintenance date is known, the period starts from it instead of the
             ' note date.
-            If FechaMtoExistente > SqlHelper.FechaMinima() Then
+            If FechaMtoExistente > zSQL.FechaMinima() Then
                 InicialMto = FechaMtoExistente.ToString("dd/MM/yyyy")
                 FinalMto = FechaMtoExistente.AddYears(1).ToString("dd/MM/yyyy")
             End If
@@ -706,7 +706,7 @@ Partial Public Class SalesNoteMaintenance
             End If
 
             If TipoConsulta = 2 Then
-                Dim FiltroFechaInicial As String = "(Fecha >= " & SqlHelper.Fecha(CDate("01/01/2018")) & ")"
+                Dim FiltroFechaInicial As String = "(Fecha >= " & zSQL.Fecha(CDate("01/01/2018")) & ")"
                 Sql = "SELECT SUM(Importe) FROM FacturasVenta_Vto" & vbCrLf
                 Sql = Sql & "WHERE (Codigo_Cliente = " & CStr(CodigoCliente) & ") AND " & FiltroFechaInicial & " AND (Pagado = 'False') AND " & FiltroSeries
                 Resultado = Adaptador.EjecutarEscalar(Sql)
@@ -779,7 +779,7 @@ Partial Public Class SalesNoteMaintenance
         End If
 
         ' Only due amounts dated on or after the sale date are counted for invoice credit.
-        FiltroFecha = "(Fecha >= " & SqlHelper.Fecha(Consulta.FechaVenta) & ")"
+        FiltroFecha = "(Fecha >= " & zSQL.Fecha(Consulta.FechaVenta) & ")"
 
         If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Factura Then
             Sql = "SELECT SUM(Importe) FROM FacturasVenta_Vto" & vbCrLf

@@ -49,7 +49,7 @@ Public Class SalesReports
 
             Do While oFechaIni <= oFechaFin
 
-                SWhereDia = "Fecha = " & SqlHelper.FechaMem(oFechaIni)
+                SWhereDia = "Fecha = " & zSQL.FechaMem(oFechaIni)
                 ' Sorting by Terminal brings each terminal's rows together; a terminal is emitted
                 ' only when the next row has a different code, so without this order one terminal
                 ' could be split into several rows.
@@ -122,9 +122,9 @@ Public Class SalesReports
             If ParametroSQL("Turno") = "'T'" Then
                 ' The shifted dates exist only here, so the date filter is built from them with
                 ' FechaEntre instead of the original parameters.
-                sWhere = "Tipo <> 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND " & SqlHelper.FechaEntre("Fecha", oFechaIni, oFechaFin)
+                sWhere = "Tipo <> 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND " & zSQL.FechaEntre("Fecha", oFechaIni, oFechaFin)
             Else
-                sWhere = "Tipo <> 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Turno = " & ParametroSQL("Turno") & " AND " & SqlHelper.FechaEntre("Fecha", oFechaIni, oFechaFin)
+                sWhere = "Tipo <> 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Turno = " & ParametroSQL("Turno") & " AND " & zSQL.FechaEntre("Fecha", oFechaIni, oFechaFin)
             End If
             sWhere &= " AND Personal = 'False'"
 
@@ -147,8 +147,8 @@ Public Class SalesReports
                             ' the current-period rows.
                             indice = indice + 1
                             ' There is no per-day breakdown here, so the row date is filled with
-                            ' SqlHelper.FechaMinima.
-                            oDtHis.AddGeneralRow(indice, SqlHelper.FechaMinima, oAnt, oTotal(1), oTotal(2), oTotal(3), oNumComensales(1), oNumComensales(2), oNumComensales(3), Decimal.Zero, Decimal.Zero, Decimal.Zero, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
+                            ' zSQL.FechaMinima.
+                            oDtHis.AddGeneralRow(indice, zSQL.FechaMinima, oAnt, oTotal(1), oTotal(2), oTotal(3), oNumComensales(1), oNumComensales(2), oNumComensales(3), Decimal.Zero, Decimal.Zero, Decimal.Zero, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
                             oTotal(1) = Decimal.Zero
                             oTotal(2) = Decimal.Zero
                             oTotal(3) = Decimal.Zero
@@ -166,7 +166,7 @@ Public Class SalesReports
             '... Insertamos la última terminal.
             If oAnt <> Decimal.Zero Then
                 indice = indice + 1
-                oDtHis.AddGeneralRow(indice, SqlHelper.FechaMinima, oAnt, oTotal(1), oTotal(2), oTotal(3), oNumComensales(1), oNumComensales(2), oNumComensales(3), Decimal.Zero, Decimal.Zero, Decimal.Zero, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
+                oDtHis.AddGeneralRow(indice, zSQL.FechaMinima, oAnt, oTotal(1), oTotal(2), oTotal(3), oNumComensales(1), oNumComensales(2), oNumComensales(3), Decimal.Zero, Decimal.Zero, Decimal.Zero, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
                 oTotal(1) = Decimal.Zero
                 oTotal(2) = Decimal.Zero
                 oTotal(3) = Decimal.Zero
@@ -243,7 +243,7 @@ Public Class SalesReports
             ' including days without sales.
             Do While oFechaIni <= oFechaFin
 
-                SWhereDia = "Fecha = " & SqlHelper.FechaMem(oFechaIni)
+                SWhereDia = "Fecha = " & zSQL.FechaMem(oFechaIni)
                 ' The terminal-change test below depends on this Terminal ordering.
                 Dim aRows As DataRow() = oD.Select(SWhereDia, "Terminal,Turno")
                 For Each [oR] In aRows
@@ -302,9 +302,9 @@ Public Class SalesReports
             oFechaFin = oFechaFin.AddYears(-1)
 
             If ParametroSQL("Turno") = "'T'" Then
-                sWhere = "Tipo <> 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND " & SqlHelper.FechaEntre("Fecha", oFechaIni, oFechaFin)
+                sWhere = "Tipo <> 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND " & zSQL.FechaEntre("Fecha", oFechaIni, oFechaFin)
             Else
-                sWhere = "Tipo <> 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Turno = " & ParametroSQL("Turno") & " AND " & SqlHelper.FechaEntre("Fecha", oFechaIni, oFechaFin)
+                sWhere = "Tipo <> 4 AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Turno = " & ParametroSQL("Turno") & " AND " & zSQL.FechaEntre("Fecha", oFechaIni, oFechaFin)
             End If
             sWhere &= " AND Personal = 'False'"
 
@@ -323,7 +323,7 @@ Public Class SalesReports
                         If oAnt <> oRHis.Terminal Then
                             ' Numbering continues from the current-period rows.
                             indice = indice + 1
-                            oDtHis.AddGeneralRow(indice, SqlHelper.FechaMinima, oAnt, oTotal(1), oTotal(2), oTotal(3), oNumComensales(1), oNumComensales(2), oNumComensales(3), Decimal.Zero, Decimal.Zero, Decimal.Zero, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
+                            oDtHis.AddGeneralRow(indice, zSQL.FechaMinima, oAnt, oTotal(1), oTotal(2), oTotal(3), oNumComensales(1), oNumComensales(2), oNumComensales(3), Decimal.Zero, Decimal.Zero, Decimal.Zero, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
                             oTotal(1) = Decimal.Zero
                             oTotal(2) = Decimal.Zero
                             oTotal(3) = Decimal.Zero
@@ -341,7 +341,7 @@ Public Class SalesReports
             '... Insertamos la última terminal.
             If oAnt <> Decimal.Zero Then
                 indice = indice + 1
-                oDtHis.AddGeneralRow(indice, SqlHelper.FechaMinima, oAnt, oTotal(1), oTotal(2), oTotal(3), oNumComensales(1), oNumComensales(2), oNumComensales(3), Decimal.Zero, Decimal.Zero, Decimal.Zero, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
+                oDtHis.AddGeneralRow(indice, zSQL.FechaMinima, oAnt, oTotal(1), oTotal(2), oTotal(3), oNumComensales(1), oNumComensales(2), oNumComensales(3), Decimal.Zero, Decimal.Zero, Decimal.Zero, 0, 0, 0, 0, 0, "", "", "", "", "", "", "", "", "", "")
                 oTotal(1) = Decimal.Zero
                 oTotal(2) = Decimal.Zero
                 oTotal(3) = Decimal.Zero

@@ -95,12 +95,12 @@ Public Class SalesReports
             ' slots zero and emits nothing.
             For a As Integer = 0 To IndiceFecha
                 PriSerie = ""
-                LV_Iva = zDatos.CrearTablaEdicion(Lista, "Fecha = " & SqlHelper.FechaMem(ListaFecha(a)), "Terminal")
+                LV_Iva = zDatos.CrearTablaEdicion(Lista, "Fecha = " & zSQL.FechaMem(ListaFecha(a)), "Terminal")
                 For b As Integer = 0 To IndiceSerie
                     numver = 0
                     ' The Select repeats the series filter, so only rows of this date and series
                     ' are accumulated.
-                    For Each FilaIva In CType(zDatos.CrearTablaEdicion(LV_Iva, "Serie = " & SqlHelper.Cadena(ListaSerie(b)), "Serie"), CapaDatos.DsDocumentos.Documentos_CabeceraDataTable).Select("Serie = " & SqlHelper.Cadena(ListaSerie(b)))
+                    For Each FilaIva In CType(zDatos.CrearTablaEdicion(LV_Iva, "Serie = " & zSQL.Cadena(ListaSerie(b)), "Serie"), CapaDatos.DsDocumentos.Documentos_CabeceraDataTable).Select("Serie = " & zSQL.Cadena(ListaSerie(b)))
                         numver += 1
                         ' The output rows take the terminal of the last document iterated, even
                         ' when the group spans several terminals.
@@ -269,10 +269,10 @@ Public Class SalesReports
 
             For a As Integer = 0 To IndiceFecha
                 PriSerie = ""
-                LV_Iva = zDatos.CrearTablaEdicion(Lista, "Fecha = " & SqlHelper.FechaMem(ListaFecha(a)), "Terminal")
+                LV_Iva = zDatos.CrearTablaEdicion(Lista, "Fecha = " & zSQL.FechaMem(ListaFecha(a)), "Terminal")
                 For b As Integer = 0 To IndiceSerie
                     numver = 0
-                    For Each FilaIva In CType(zDatos.CrearTablaEdicion(LV_Iva, "Serie = " & SqlHelper.Cadena(ListaSerie(b)), "Serie"), CapaDatos.DsDocumentos.Documentos_CabeceraDataTable).Select("Serie = " & SqlHelper.Cadena(ListaSerie(b)))
+                    For Each FilaIva In CType(zDatos.CrearTablaEdicion(LV_Iva, "Serie = " & zSQL.Cadena(ListaSerie(b)), "Serie"), CapaDatos.DsDocumentos.Documentos_CabeceraDataTable).Select("Serie = " & zSQL.Cadena(ListaSerie(b)))
                         numver += 1
                         TerRec = FilaIva.Terminal
                         If FilaIva.IVA1 <> 0 Then
@@ -532,7 +532,7 @@ Public Class SalesReports
             For i As Integer = 1 To 7
                 ' The weekday name goes in the sixth argument, where detail rows carry the
                 ' document number, and diners go in the fifth.
-                L_TotDias.aqcb(i, SqlHelper.FechaMinima, SqlHelper.FechaMinima, SqlHelper.FechaMinima, DiasPersonas(i), NomDia(i), 0, "", DiasTotMinutos(i), "", DiasNumDias(i))
+                L_TotDias.aqcb(i, zSQL.FechaMinima, zSQL.FechaMinima, zSQL.FechaMinima, DiasPersonas(i), NomDia(i), 0, "", DiasTotMinutos(i), "", DiasNumDias(i))
             Next
 
 

@@ -90,7 +90,7 @@ Partial Public Class SalesReports
                     DesDeparQueda = regdep.Descripcion
                 Next
 
-                t_Depar_Plus.AddDeparPlusRow(Xi, SqlHelper.FechaMinima, TXtmp, Subtmp, PluCod(Xi), 0, 0, IdDepar, PluDes(Xi), "", DesDeparQueda, 0)
+                t_Depar_Plus.AddDeparPlusRow(Xi, zSQL.FechaMinima, TXtmp, Subtmp, PluCod(Xi), 0, 0, IdDepar, PluDes(Xi), "", DesDeparQueda, 0)
                 ' Reset per code because the totals are declared once, outside the loop.
                 TXtmp = 0
                 Subtmp = 0
@@ -203,7 +203,7 @@ Partial Public Class SalesReports
                 Next
 
                 Contador = Contador + 1
-                t_Depar_Plus.AddDeparPlusRow(Contador, SqlHelper.FechaMinima, TXtmp, Subtmp, PluCod(Xi), 0, 0, IdDepar, PluDes(Xi), "", DesDeparQueda, 0)
+                t_Depar_Plus.AddDeparPlusRow(Contador, zSQL.FechaMinima, TXtmp, Subtmp, PluCod(Xi), 0, 0, IdDepar, PluDes(Xi), "", DesDeparQueda, 0)
                 TXtmp = 0
                 Subtmp = 0
             Next

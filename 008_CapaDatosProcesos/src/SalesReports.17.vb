@@ -185,7 +185,7 @@ Partial Public Class SalesReports
 
                     ' Within one terminal and date, documents are taken by series. A run of the
                     ' same series with consecutive numbers forms one line.
-                    For Each FilaDoc In TablaDocs.Select(CampoFecha & " = " & SqlHelper.FechaMem(ArrFechas(NFecha)) & " AND Terminal = " & CodigosTerminal(NTerm), "Serie")
+                    For Each FilaDoc In TablaDocs.Select(CampoFecha & " = " & zSQL.FechaMem(ArrFechas(NFecha)) & " AND Terminal = " & CodigosTerminal(NTerm), "Serie")
 
                         ' Running total of all document totals across every terminal and date. It
                         ' is checked against the payments at the end.
@@ -208,7 +208,7 @@ Partial Public Class SalesReports
                             ' Payments are read for the whole series on this terminal and date,
                             ' not just the numbers in the line. Each close sums the series again
                             ' from zero.
-                            For Each FilaTickets In TablaTickets.Select("Serie = " & SqlHelper.Cadena(SerieA) & " AND Fecha = " & SqlHelper.FechaMem(ArrFechas(NFecha)) & " AND Terminal = " & CodigosTerminal(NTerm))
+                            For Each FilaTickets In TablaTickets.Select("Serie = " & zSQL.Cadena(SerieA) & " AND Fecha = " & zSQL.FechaMem(ArrFechas(NFecha)) & " AND Terminal = " & CodigosTerminal(NTerm))
                                 ' The payment code is used as an array index, so codes must lie
                                 ' between 0 and 99.
                                 FormasPago(CInt(FilaTickets.Forma_Pago)) = FilaTickets.Forma_Pago
@@ -419,7 +419,7 @@ Partial Public Class SalesReports
                     Next
 
                     'Apunto los totales faltantes del documento anterior
-                    For Each FilaTickets In TablaTickets.Select("Serie = " & SqlHelper.Cadena(SerieA) & " AND Fecha = " & SqlHelper.FechaMem(ArrFechas(NFecha)) & " AND Terminal = " & CodigosTerminal(NTerm))
+                    For Each FilaTickets In TablaTickets.Select("Serie = " & zSQL.Cadena(SerieA) & " AND Fecha = " & zSQL.FechaMem(ArrFechas(NFecha)) & " AND Terminal = " & CodigosTerminal(NTerm))
                         ' Closes the last group of this terminal and date, which always ends its
                         ' series.
                         FormasPago(CInt(FilaTickets.Forma_Pago)) = FilaTickets.Forma_Pago
@@ -610,7 +610,7 @@ Partial Public Class SalesReports
             For Fp2 As Integer = 0 To 99
                 If DocBasesHay(Fp2) Then
                     ' The slot index keys each VAT summary row. Each row holds one rate.
-                    TablaIva.AddIvaRow(New Decimal(Fp2), SqlHelper.FechaMinima(), DocBases(Fp2), DocBasesValor(Fp2), DocCuotas(Fp2), 0, 0, 0, " ", " ", " ", Terminalt)
+                    TablaIva.AddIvaRow(New Decimal(Fp2), zSQL.FechaMinima(), DocBases(Fp2), DocBasesValor(Fp2), DocCuotas(Fp2), 0, 0, 0, " ", " ", " ", Terminalt)
                 End If
             Next
 
@@ -642,7 +642,7 @@ Partial Public Class SalesReports
                 If FormasPago(i) > 0 Then
                     Libre = Libre + 1
                     FormasPagoCadena(i) = PaymentFormNames.FindPaymentMethod(FormasPago(i))
-                    TablaFP.AddFpRow(New Decimal(Libre), SqlHelper.FechaMinima(), TotDocFp(i), TotalFP(i), FormasPago(i), 0, 0, 0, FormasPagoCadena(i), " ", " ", 0D)
+                    TablaFP.AddFpRow(New Decimal(Libre), zSQL.FechaMinima(), TotDocFp(i), TotalFP(i), FormasPago(i), 0, 0, 0, FormasPagoCadena(i), " ", " ", 0D)
                 End If
             Next
 
@@ -651,7 +651,7 @@ Partial Public Class SalesReports
                 Libre = Libre + 1
                 FormasPagoCadena(0) = "Pendiente de Cobro"
                 ' The pending row uses method code 999 and its own label.
-                TablaFP.AddFpRow(New Decimal(Libre), SqlHelper.FechaMinima(), TotDocFp(0), TotalFP(0), 999D, 0, 0, 0, FormasPagoCadena(0), " ", " ", 0D)
+                TablaFP.AddFpRow(New Decimal(Libre), zSQL.FechaMinima(), TotDocFp(0), TotalFP(0), 999D, 0, 0, 0, FormasPagoCadena(0), " ", " ", 0D)
             End If
 
             Dim Fp1 As String = ""

@@ -77,7 +77,7 @@ Partial Public Class SalesReports
                 msgIntermedio = "NO SE PUEDE EJECUTAR EL LISTADO. EXISTEN COMPROBACIONES DE STOCK ENTRE LOS DÍAS " & fechaDesde.ToString("dd/MM/yyyy") & " Y " & fechaFinal.AddDays(-1).ToString("dd/MM/yyyy") & " PARA EL ALMACÉN " & almacen.ToString()
             End If
 
-            CapaUtil.SqlHelper.FechaEntre("Hora", fechaDesde, fechaHasta)
+            CapaUtil.zSQL.FechaEntre("Hora", fechaDesde, fechaHasta)
 
             ' When several checks fail, only one message is shown, in this priority: start date,
             ' end date, in-between counts.
@@ -111,7 +111,7 @@ Partial Public Class SalesReports
             tablas = "dbo.AlbaranesC_Lineas LEFT OUTER JOIN dbo.Articulos ON dbo.AlbaranesC_Lineas.Cod_Articulo = dbo.Articulos.Codigo"
             ' Purchases are filtered by the line's own warehouse, while till lines are filtered by
             ' the terminal's Almacen_Salida.
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.AlbaranesC_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.AlbaranesC_Lineas.Cod_Almacen = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.AlbaranesC_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.AlbaranesC_Lineas.Cod_Almacen = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
             agrupar = "dbo.Articulos.Codigo, dbo.Articulos.Descripcion"
             adaptador.Fill(dtCompras, campos, tablas, condicion, "Articulos.Codigo", False, True, agrupar)
 
@@ -127,7 +127,7 @@ Partial Public Class SalesReports
 
             dtPersonal = New DataTable()
             tablas = "dbo.Articulos RIGHT OUTER JOIN dbo.Documentos_Lineas INNER JOIN dbo.Terminales ON dbo.Documentos_Lineas.Terminal = dbo.Terminales.Codigo ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU"
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Personal = 1) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Personal = 1) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
             adaptador.Fill(dtPersonal, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtPersonalComb = New DataTable()
@@ -135,17 +135,17 @@ Partial Public Class SalesReports
             ' require it to be above zero. This attributes the combined component to its own
             ' article.
             tablas = "dbo.Articulos RIGHT OUTER JOIN dbo.Documentos_Lineas INNER JOIN dbo.Terminales ON dbo.Documentos_Lineas.Terminal = dbo.Terminales.Codigo ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU_Aux_Combinado"
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Personal = 1) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ") AND (dbo.Documentos_Lineas.PLU_Aux_Combinado > 0)"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Personal = 1) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ") AND (dbo.Documentos_Lineas.PLU_Aux_Combinado > 0)"
             adaptador.Fill(dtPersonalComb, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtInvitaciones = New DataTable()
             tablas = "dbo.Articulos RIGHT OUTER JOIN dbo.Documentos_Lineas INNER JOIN dbo.Terminales ON dbo.Documentos_Lineas.Terminal = dbo.Terminales.Codigo ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU"
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Invitacion = 1) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Invitacion = 1) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
             adaptador.Fill(dtInvitaciones, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtInvitacionesComb = New DataTable()
             tablas = "dbo.Articulos RIGHT OUTER JOIN dbo.Documentos_Lineas INNER JOIN dbo.Terminales ON dbo.Documentos_Lineas.Terminal = dbo.Terminales.Codigo ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU_Aux_Combinado"
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Invitacion = 1) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ") AND (dbo.Documentos_Lineas.PLU_Aux_Combinado>0)"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Invitacion = 1) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ") AND (dbo.Documentos_Lineas.PLU_Aux_Combinado>0)"
             adaptador.Fill(dtInvitacionesComb, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtVentas = New DataTable()
@@ -153,24 +153,24 @@ Partial Public Class SalesReports
             ' Sales are lines that are neither staff nor invitation. Together with the two queries
             ' above, every line with Tipo other than 3 falls in exactly one of the three groups,
             ' according to the Personal and Invitacion flags.
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Personal = 0) AND (dbo.Documentos_Lineas.Invitacion = 0) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Personal = 0) AND (dbo.Documentos_Lineas.Invitacion = 0) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
             adaptador.Fill(dtVentas, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtVentasComb = New DataTable()
             tablas = "dbo.Articulos RIGHT OUTER JOIN dbo.Documentos_Lineas INNER JOIN dbo.Terminales ON dbo.Documentos_Lineas.Terminal = dbo.Terminales.Codigo ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU_Aux_Combinado"
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Personal = 0) AND (dbo.Documentos_Lineas.Invitacion = 0) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ") AND (dbo.Documentos_Lineas.PLU_Aux_Combinado>0)"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Personal = 0) AND (dbo.Documentos_Lineas.Invitacion = 0) AND (dbo.Documentos_Lineas.Tipo <> 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ") AND (dbo.Documentos_Lineas.PLU_Aux_Combinado>0)"
             adaptador.Fill(dtVentasComb, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtMermasEntrada = New DataTable()
             tablas = "dbo.Articulos RIGHT OUTER JOIN dbo.Documentos_Lineas INNER JOIN dbo.Terminales ON dbo.Documentos_Lineas.Terminal = dbo.Terminales.Codigo ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU"
             ' Tipo 3 lines are waste. A negative Unidades goes to MermasEntrada and a positive one
             ' to MermasSalida, and lines with zero units are in neither.
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Unidades < 0) AND (dbo.Documentos_Lineas.Tipo = 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Unidades < 0) AND (dbo.Documentos_Lineas.Tipo = 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
             adaptador.Fill(dtMermasEntrada, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtMermasSalida = New DataTable()
             tablas = "dbo.Articulos RIGHT OUTER JOIN dbo.Documentos_Lineas INNER JOIN dbo.Terminales ON dbo.Documentos_Lineas.Terminal = dbo.Terminales.Codigo ON dbo.Articulos.Codigo = dbo.Documentos_Lineas.PLU"
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Unidades > 0) AND (dbo.Documentos_Lineas.Tipo = 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Documentos_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.Documentos_Lineas.Unidades > 0) AND (dbo.Documentos_Lineas.Tipo = 3) AND (dbo.Terminales.Almacen_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
             adaptador.Fill(dtMermasSalida, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtTraspasoEntrada = New DataTable()
@@ -180,14 +180,14 @@ Partial Public Class SalesReports
             tablas = "dbo.TraspasoAlmacenes_Lineas LEFT OUTER JOIN dbo.Articulos ON dbo.TraspasoAlmacenes_Lineas.Cod_Articulo = dbo.Articulos.Codigo"
             ' The same transfer lines table feeds both directions. Alma_Entrada selects stock
             ' coming into this warehouse, and Alma_Salida below selects stock going out of it.
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.TraspasoAlmacenes_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.TraspasoAlmacenes_Lineas.Alma_Entrada = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.TraspasoAlmacenes_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.TraspasoAlmacenes_Lineas.Alma_Entrada = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
             agrupar = "dbo.Articulos.Codigo, dbo.Articulos.Descripcion"
             adaptador.Fill(dtTraspasoEntrada, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
             dtTraspasoSalida = New DataTable()
             campos = "dbo.Articulos.Codigo, dbo.Articulos.Descripcion, SUM(dbo.TraspasoAlmacenes_Lineas.Uds) AS Uni"
             tablas = "dbo.TraspasoAlmacenes_Lineas LEFT OUTER JOIN dbo.Articulos ON dbo.TraspasoAlmacenes_Lineas.Cod_Articulo = dbo.Articulos.Codigo"
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.TraspasoAlmacenes_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.TraspasoAlmacenes_Lineas.Alma_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.TraspasoAlmacenes_Lineas.Fecha", fechaDesde, fechaHasta) & " AND (dbo.TraspasoAlmacenes_Lineas.Alma_Salida = " & ParametroSQL("Almacen") & ") AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ")"
             agrupar = "dbo.Articulos.Codigo, dbo.Articulos.Descripcion"
             adaptador.Fill(dtTraspasoSalida, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 
@@ -196,7 +196,7 @@ Partial Public Class SalesReports
             tablas = "dbo.Regularizaciones_Lineas LEFT OUTER JOIN dbo.Articulos ON dbo.Regularizaciones_Lineas.Cod_Articulo = dbo.Articulos.Codigo"
             ' Both bounds are fechaHasta, so only adjustments dated on the final day are counted,
             ' not those across the whole range.
-            condicion = CapaUtil.SqlHelper.FechaEntre("dbo.Regularizaciones_Lineas.Fecha", fechaHasta, fechaHasta) & " AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ") AND (dbo.Regularizaciones_Lineas.Almacen = " & ParametroSQL("Almacen") & ")"
+            condicion = CapaUtil.zSQL.FechaEntre("dbo.Regularizaciones_Lineas.Fecha", fechaHasta, fechaHasta) & " AND (dbo.Articulos.CodSubfamilia >= " & ParametroSQL("SubFamiliaInicial") & " AND dbo.Articulos.CodSubfamilia <= " & ParametroSQL("SubFamiliaFinal") & ") AND (dbo.Regularizaciones_Lineas.Almacen = " & ParametroSQL("Almacen") & ")"
             agrupar = "dbo.Articulos.Codigo, dbo.Articulos.Descripcion"
             adaptador.Fill(dtRegularizaciones, campos, tablas, condicion, "dbo.Articulos.Codigo", False, True, agrupar)
 

@@ -125,7 +125,7 @@ Partial Public Class SalesReports
             For conDia = 0 To conFecha
                 ' Within a date, rows come sorted by shift, so a change of Turno closes the
                 ' previous shift's group.
-                lista = dtEspecial.Select("Fecha = " & SqlHelper.FechaMem(dtArray(conDia)), "Turno")
+                lista = dtEspecial.Select("Fecha = " & zSQL.FechaMem(dtArray(conDia)), "Turno")
                 For i = 0 To lista.Length - 1
                     rwEspecial = lista(i)
                     If dbAux = -1 Then

@@ -96,7 +96,7 @@ Partial Public Class SalesReports
                     nHaSe = ""
                     Serie = ""
 
-                    sKey = "Fecha = " & SqlHelper.FechaMem(nFech(it2)) & " AND Terminal = " & nTerm(Tck)
+                    sKey = "Fecha = " & zSQL.FechaMem(nFech(it2)) & " AND Terminal = " & nTerm(Tck)
                     For Each regDocC In tDocC.Select(sKey, "Serie")
 
                         tNetF += regDocC.Total_Documento ' acumulado

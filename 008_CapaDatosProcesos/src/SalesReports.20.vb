@@ -97,7 +97,7 @@ Partial Public Class SalesReports
 
                         ' Insertamos en los registros llenos del liquidado
                         DtInf.AddGeneralRow(LiCliente, _
-                                            SqlHelper.FechaMinima(), _
+                                            zSQL.FechaMinima(), _
                                             ImpCliente, _
                                             0, 0, 0, 0, 0, 0, 0, TermCli, _
                                             ComCliente, 0, 0, 0, 0, 0, _
@@ -165,7 +165,7 @@ Partial Public Class SalesReports
 
                 ' Insertamos en los registros llenos del liquidado
                 DtInf.AddGeneralRow(LiCliente, _
-                                    SqlHelper.FechaMinima(), _
+                                    zSQL.FechaMinima(), _
                                     ImpCliente, _
                                     0, 0, 0, 0, 0, 0, 0, TermCli, _
                                     ComCliente, 0, 0, 0, 0, 0, _
@@ -245,7 +245,7 @@ Partial Public Class SalesReports
                         ' that number has no rows.
                         For WI As Integer = 0 To LiArt
                             DtInf.AddGeneralRow(LiCliente, _
-                                           SqlHelper.FechaMinima(), _
+                                           zSQL.FechaMinima(), _
                                            ComCliente, _
                                            PLUArt(WI), UdsArt(WI), ImpArt(WI), _
                                            0, 0, 0, 0, 0, 0, _
@@ -263,7 +263,7 @@ Partial Public Class SalesReports
                     Condicion = "Tipo = " & LoCliente.Tipo.ToString _
                               & " AND Numero = " & LoCliente.Numero.ToString _
                               & " AND Terminal = " & LoCliente.Terminal.ToString _
-                              & " AND Fecha = " & SqlHelper.Fecha(LoCliente.Fecha)
+                              & " AND Fecha = " & zSQL.Fecha(LoCliente.Fecha)
 
                     Ta.FillMasivo(DsLin, "*", "Documentos_Lineas", Condicion, "PLU", False, True, "")
                     ' PLUArt, DescArt, UdsArt and ImpArt are parallel arrays that share LiArt as
@@ -319,7 +319,7 @@ Partial Public Class SalesReports
                 NomCliente = CustomerMaintenance.NombreCliente(ComCliente, False, False)
                 For WI As Integer = 0 To LiArt
                     DtInf.AddGeneralRow(LiCliente, _
-                                        SqlHelper.FechaMinima(), _
+                                        zSQL.FechaMinima(), _
                                         ComCliente, _
                                         PLUArt(WI), UdsArt(WI), ImpArt(WI), _
                                         0, 0, 0, 0, 0, 0, _
@@ -420,7 +420,7 @@ Partial Public Class SalesReports
                         End If
                         For WI As Integer = 0 To LiArt
                             DtInf.AddGeneralRow(LiCliente, _
-                                           SqlHelper.FechaMinima(), _
+                                           zSQL.FechaMinima(), _
                                            ComCliente, _
                                            PLUArt(WI), UdsArt(WI), ImpArt(WI), _
                                            0, 0, 0, 0, 0, 0, _
@@ -437,7 +437,7 @@ Partial Public Class SalesReports
                     Condicion = "Tipo = " & LoCliente.Tipo.ToString _
                               & " AND Numero = " & LoCliente.Numero.ToString _
                               & " AND Terminal = " & LoCliente.Terminal.ToString _
-                              & " AND Fecha = " & SqlHelper.Fecha(LoCliente.Fecha)
+                              & " AND Fecha = " & zSQL.Fecha(LoCliente.Fecha)
 
                     Ta.FillMasivo(DsLin, "*", "Documentos_Lineas", Condicion, "PLU", False, True, "")
                     For Each LoLin In DsLin
@@ -511,7 +511,7 @@ Partial Public Class SalesReports
                 End If
                 For WI As Integer = 0 To LiArt
                     DtInf.AddGeneralRow(LiCliente, _
-                                        SqlHelper.FechaMinima(), _
+                                        zSQL.FechaMinima(), _
                                         ComCliente, _
                                         PLUArt(WI), UdsArt(WI), ImpArt(WI), _
                                         0, 0, 0, 0, 0, 0, _
@@ -592,7 +592,7 @@ Partial Public Class SalesReports
                         NumCliente = CustomerMaintenance.NumeroSubCliente(ComCliente, SDOCliente)
                         For WI As Integer = 0 To LiArt
                             DtInf.AddGeneralRow(LiCliente, _
-                                           SqlHelper.FechaMinima(), _
+                                           zSQL.FechaMinima(), _
                                            ComCliente, _
                                            PLUArt(WI), UdsArt(WI), ImpArt(WI), _
                                            SDOCliente, 0, 0, 0, 0, 0, _
@@ -611,7 +611,7 @@ Partial Public Class SalesReports
                         NumCliente = CustomerMaintenance.NumeroSubCliente(ComCliente, SDOCliente)
                         For WI As Integer = 0 To LiArt
                             DtInf.AddGeneralRow(LiCliente, _
-                                           SqlHelper.FechaMinima(), _
+                                           zSQL.FechaMinima(), _
                                            ComCliente, _
                                            PLUArt(WI), UdsArt(WI), ImpArt(WI), _
                                            SDOCliente, 0, 0, 0, 0, 0, _
@@ -631,7 +631,7 @@ Partial Public Class SalesReports
                     CondiSDO = "Tipo = " & LoCliente.Tipo.ToString _
                               & " AND Numero = " & LoCliente.Numero.ToString _
                               & " AND Terminal = " & LoCliente.Terminal.ToString _
-                              & " AND Fecha = " & SqlHelper.Fecha(LoCliente.Fecha)
+                              & " AND Fecha = " & zSQL.Fecha(LoCliente.Fecha)
 
                     Ta.FillMasivo(DsLin, "*", "Documentos_Lineas", CondiSDO, "PLU", False, True, "")
                     For Each LoLin In DsLin
@@ -680,7 +680,7 @@ Partial Public Class SalesReports
                 NumCliente = CustomerMaintenance.NumeroSubCliente(ComCliente, SDOCliente)
                 For WI As Integer = 0 To LiArt
                     DtInf.AddGeneralRow(LiCliente, _
-                                        SqlHelper.FechaMinima(), _
+                                        zSQL.FechaMinima(), _
                                         ComCliente, _
                                         PLUArt(WI), UdsArt(WI), ImpArt(WI), _
                                         SDOCliente, 0, 0, 0, 0, 0, _

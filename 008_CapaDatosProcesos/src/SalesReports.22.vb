@@ -88,7 +88,7 @@ Partial Public Class SalesReports
 
                 If Not bas(i) = 0 Then
                     numivas += 1
-                    ivas.Add(numivas, SqlHelper.FechaMinima, por(i), bas(i), iva(i), 0, 0, 0, " ", " ", " ", 0)
+                    ivas.Add(numivas, zSQL.FechaMinima, por(i), bas(i), iva(i), 0, 0, 0, " ", " ", " ", 0)
                 End If
 
             Next
@@ -214,9 +214,9 @@ Partial Public Class SalesReports
 
 
             If Lote.Trim() <> "" And Lote.Trim() <> "T" Then
-                wh = SqlHelper.FechaEntre("AlbaranesVenta_SubLineas_Stock.Fecha", fechaini, fechafin) & " AND AlbaranesVenta_SubLineas_Stock.Articulo = " & articulo & " AND AlbaranesVenta_SubLineas_Stock.Lote = '" & Lote.Replace("'", "''") & "'"
+                wh = zSQL.FechaEntre("AlbaranesVenta_SubLineas_Stock.Fecha", fechaini, fechafin) & " AND AlbaranesVenta_SubLineas_Stock.Articulo = " & articulo & " AND AlbaranesVenta_SubLineas_Stock.Lote = '" & Lote.Replace("'", "''") & "'"
             Else
-                wh = SqlHelper.FechaEntre("AlbaranesVenta_SubLineas_Stock.Fecha", fechaini, fechafin) & " AND AlbaranesVenta_SubLineas_Stock.Articulo = " & articulo
+                wh = zSQL.FechaEntre("AlbaranesVenta_SubLineas_Stock.Fecha", fechaini, fechafin) & " AND AlbaranesVenta_SubLineas_Stock.Articulo = " & articulo
             End If
 
 
@@ -228,9 +228,9 @@ Partial Public Class SalesReports
 
             If Lote.Trim() <> "" And Lote.Trim() <> "T" Then
                 ' Till documents name the article in the PLU column.
-                wh = SqlHelper.FechaEntre("Documentos_LotesNSerie.Fecha", fechaini, fechafin) & " AND Documentos_LotesNSerie.PLU = " & articulo & " AND Documentos_LotesNSerie.Lote = '" & Lote.Replace("'", "''") & "'"
+                wh = zSQL.FechaEntre("Documentos_LotesNSerie.Fecha", fechaini, fechafin) & " AND Documentos_LotesNSerie.PLU = " & articulo & " AND Documentos_LotesNSerie.Lote = '" & Lote.Replace("'", "''") & "'"
             Else
-                wh = SqlHelper.FechaEntre("Documentos_LotesNSerie.Fecha", fechaini, fechafin) & " AND Documentos_LotesNSerie.PLU = " & articulo
+                wh = zSQL.FechaEntre("Documentos_LotesNSerie.Fecha", fechaini, fechafin) & " AND Documentos_LotesNSerie.PLU = " & articulo
             End If
 
             Ta.Fill(tpv, cls, frm, wh, "", False, True, "")
@@ -509,7 +509,7 @@ Partial Public Class SalesReports
 
                 For Each ab In t.Select("Codigo_Cliente = " & artcli(ncli))
                     'ALBARANES
-                    desfecha = SqlHelper.FechaMinima
+                    desfecha = zSQL.FechaMinima
 
                     ' Expiry comes from the first lot line with the same lot. If there is none, it
                     ' stays at FechaMinima. Lot lines were loaded for this article only, so a lot
@@ -531,7 +531,7 @@ Partial Public Class SalesReports
 
                 For Each itr In tpv.Select("Codigo_Cliente = " & artcli(ncli))
                     'TPV
-                    desfecha = SqlHelper.FechaMinima
+                    desfecha = zSQL.FechaMinima
 
                     ban = _DsLotes.Select("Lote = '" & CType(itr, DsInformesTres.DtTpvLotesRow).Lote & "'")
 

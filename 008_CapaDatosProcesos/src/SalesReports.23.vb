@@ -44,16 +44,16 @@ Partial Public Class SalesReports
             ' Slots 1 to 4 start empty, so any season not found below keeps the code "" and the
             ' minimum dates.
             For Invert = 1 To 4
-                FechaInicial(Invert) = SqlHelper.FechaMinima()
-                FechaFinal(Invert) = SqlHelper.FechaMinima()
+                FechaInicial(Invert) = zSQL.FechaMinima()
+                FechaFinal(Invert) = zSQL.FechaMinima()
                 VtTemporadas(Invert) = ""
             Next
 
             '5:Otras temporadas
-            FechaInicial(5) = SqlHelper.FechaMinima()
+            FechaInicial(5) = zSQL.FechaMinima()
             ' Slot 5 spans the whole date range and carries a translated label instead of a season
             ' code, so it collects every row the other slots do not claim.
-            FechaFinal(5) = SqlHelper.FechaMaxima()
+            FechaFinal(5) = zSQL.FechaMaxima()
             VtTemporadas(5) = Traducs.Traducs.Traduc(12155)
 
             ' When "1" is chosen, the season table is not walked. Cont stays -1 and the arrays are
@@ -338,7 +338,7 @@ Partial Public Class SalesReports
                 End If
                 ' Uds and Total go to the first unit and amount columns, which marks this row as
                 ' the purchase side.
-                dt.AddGeneral1Row(Contador, SqlHelper.FechaMinima, 0, Row0.CodFamilia, Row0.Cod_Proveedor, 0, 0, Row0.Uds, 0, 0, 0, 0, Convert.ToInt32(Row0.CodSubfamilia), 0, 0, 0, 0, 0, Row0.Total, 0, 0, 0, 0, Familia, NomProveedor, "", SubFamilia, "", "", "", "", "", 0, 0, 0, 0, 0)
+                dt.AddGeneral1Row(Contador, zSQL.FechaMinima, 0, Row0.CodFamilia, Row0.Cod_Proveedor, 0, 0, Row0.Uds, 0, 0, 0, 0, Convert.ToInt32(Row0.CodSubfamilia), 0, 0, 0, 0, 0, Row0.Total, 0, 0, 0, 0, Familia, NomProveedor, "", SubFamilia, "", "", "", "", "", 0, 0, 0, 0, 0)
 
             Next
 
@@ -374,7 +374,7 @@ Partial Public Class SalesReports
 
                 ' Sales go to the second unit and amount columns. The same group can appear once
                 ' from purchases and once from each sales source.
-                dt.AddGeneral1Row(Contador, SqlHelper.FechaMinima, 0, Row0.CodFamilia, Row0.Cod_Proveedor, 0, 0, 0, Row0.Uds, 0, 0, 0, Convert.ToInt32(Row0.CodSubfamilia), 0, 0, 0, 0, 0, 0, Row0.Total, 0, 0, 0, Familia, NomProveedor, "", SubFamilia, "", "", "", "", "", 0, 0, 0, 0, 0)
+                dt.AddGeneral1Row(Contador, zSQL.FechaMinima, 0, Row0.CodFamilia, Row0.Cod_Proveedor, 0, 0, 0, Row0.Uds, 0, 0, 0, Convert.ToInt32(Row0.CodSubfamilia), 0, 0, 0, 0, 0, 0, Row0.Total, 0, 0, 0, Familia, NomProveedor, "", SubFamilia, "", "", "", "", "", 0, 0, 0, 0, 0)
             Next
 
             ' Sales delivery notes filter by series instead of terminal.
@@ -407,7 +407,7 @@ Partial Public Class SalesReports
                     SubFamilia = Row0.DescSubFam
                 End If
                 c3 = Convert.ToInt32(Row0.CodSubfamilia)
-                dt.AddGeneral1Row(Contador, SqlHelper.FechaMinima, 0, Row0.CodFamilia, Row0.Cod_Proveedor, 0, 0, 0, Row0.Uds, 0, 0, 0, c3, 0, 0, 0, 0, 0, 0, Row0.Total, 0, 0, 0, Familia, NomProveedor, "", SubFamilia, "", "", "", "", "", 0, 0, 0, 0, 0)
+                dt.AddGeneral1Row(Contador, zSQL.FechaMinima, 0, Row0.CodFamilia, Row0.Cod_Proveedor, 0, 0, 0, Row0.Uds, 0, 0, 0, c3, 0, 0, 0, 0, 0, 0, Row0.Total, 0, 0, 0, Familia, NomProveedor, "", SubFamilia, "", "", "", "", "", 0, 0, 0, 0, 0)
             Next
             EnlazarListado(dt)
         End Sub

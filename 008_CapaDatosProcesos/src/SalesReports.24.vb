@@ -371,7 +371,7 @@ Partial Class SalesReports
                 Next
                 ' The summary row gets the minimum date and zeroed dimensions and key because it
                 ' spans every date and source. Only the dimension texts identify the variant.
-                TablaLista2.AddVistaVentasTpvTycRow(Articulos(IndBucle), UnidadesTodas, DescripcionArt(IndBucle), 0, SqlHelper.FechaMinima(), ListaExpr1(IndBucle), _
+                TablaLista2.AddVistaVentasTpvTycRow(Articulos(IndBucle), UnidadesTodas, DescripcionArt(IndBucle), 0, CapaUtil.zSQL.FechaMinima(), ListaExpr1(IndBucle), _
                                                     ListaExpr2(IndBucle), ListaExpr3(IndBucle), 0, 0, 0, 0, 0, "")
                 ' Must be reset here, or each variant's total would include every variant before
                 ' it.
@@ -586,7 +586,7 @@ Partial Class SalesReports
                 Next
                 ' The summary row spans all dates, so it carries the minimum date and zeroed
                 ' dimensions and key.
-                TablaLista2.AddVistaVentasTpvTycRow(Articulos(IndBucle), UnidadesTodas, DescripcionArt(IndBucle), 0, SqlHelper.FechaMinima(), ListaExpr1(IndBucle),
+                TablaLista2.AddVistaVentasTpvTycRow(Articulos(IndBucle), UnidadesTodas, DescripcionArt(IndBucle), 0, CapaUtil.zSQL.FechaMinima(), ListaExpr1(IndBucle),
                                                     ListaExpr2(IndBucle), ListaExpr3(IndBucle), 0, 0, 0, 0, 0, "")
                 ' Must be reset, or each total would carry over the previous variants.
                 UnidadesTodas = 0

@@ -70,7 +70,7 @@ Public Class SalesReports
                 bfTa = bfBas - bfUPC
                 bfEspe = bfBas - bfPMC
                 bfCont += 1
-                dsListado.AddGeneralRow(bfCont, CapaUtil.SqlHelper.FechaMinima, ArticulosSelecionados(I),
+                dsListado.AddGeneralRow(bfCont, CapaUtil.zSQL.FechaMinima, ArticulosSelecionados(I),
                                bfUni, bfBas, bfUPC, bfPMC, bfTa, bfEspe, 0, 0, 0,
                                0, 0, 0, 0, 0, bfDes, "", "", "", "", "", "", "", "", "")
                 ' bfDes is overwritten by every article that has at least one row, and bfCont must
@@ -129,7 +129,7 @@ Public Class SalesReports
                 bfTa = bfBas - bfUPC
                 bfEspe = bfBas - bfPMC
                 bfCont += 1
-                dsListado.AddGeneralRow(bfCont, CapaUtil.SqlHelper.FechaMinima, ArticulosSelecionados(I),
+                dsListado.AddGeneralRow(bfCont, CapaUtil.zSQL.FechaMinima, ArticulosSelecionados(I),
                               bfUni, bfBas, bfUPC, bfPMC, bfTa, bfEspe, 0, 0, 0,
                               0, 0, 0, 0, 0, bfDes, "", "", "", "", "", "", "", "", "")
                 bfUni = 0 : bfBas = 0 : bfPMC = 0 : bfUPC = 0 : bfTa = 0 : bfEspe = 0
@@ -382,7 +382,7 @@ Public Class SalesReports
                         ' kinds.
                         IndLinea += 1
 
-                        dsListado.AddGeneral1Row(IndLinea, CapaUtil.SqlHelper.FechaMinima, Dep(Ind1),
+                        dsListado.AddGeneral1Row(IndLinea, CapaUtil.zSQL.FechaMinima, Dep(Ind1),
                                   dsRwAux.PLU, UntPlusLiq, 0,
                                   UntPlusPer, UntPlusInv, dsRwAux.Total_Con_Rec_Dto,
                                   dsRwAux.UPC, dsRwAux.PMC, 0,
@@ -430,7 +430,7 @@ Public Class SalesReports
 
                             IndLinea += 1
 
-                            dsListado.AddGeneral1Row(IndLinea, CapaUtil.SqlHelper.FechaMinima, Dep(Ind1),
+                            dsListado.AddGeneral1Row(IndLinea, CapaUtil.zSQL.FechaMinima, Dep(Ind1),
                                       dsRwAux.PLU, UntPlusLiq, 0,
                                       UntPlusPer, UntPlusInv, dsRwAux.Total_Base_Comb_Con_Rec_Dto,
                                       dsRwAux.UPC_Base_Combinado, dsRwAux.PMC_Base_Combinado, 0,
@@ -475,7 +475,7 @@ Public Class SalesReports
 
                             ' The auxiliary row uses the auxiliary code, description, agreed price
                             ' and split totals, with the units of the whole combined line.
-                            dsListado.AddGeneral1Row(IndLinea, CapaUtil.SqlHelper.FechaMinima, Dep(Ind1),
+                            dsListado.AddGeneral1Row(IndLinea, CapaUtil.zSQL.FechaMinima, Dep(Ind1),
                                  dsRwAux.PLU_Aux_Combinado, UntPlusLiq, 0,
                                  UntPlusPer, UntPlusInv,
                                           dsRwAux.Total_Aux_Comb_Con_Rec_Dto, dsRwAux.UPC_Aux_Combinado, dsRwAux.PMC_Aux_Combinado, 0,

@@ -1,4 +1,4 @@
-Imports CapaUtil.SqlHelper
+Imports CapaUtil.zSQL
 
 Partial Public Class SalesReports
    Public Class PluSalesReport2

@@ -206,7 +206,7 @@ Partial Public Class SalesReports
                 If (TerminalAnt > 0 AndAlso TerminalAnt <> drC.Terminal) Or (DiaSemana > 0 AndAlso DiaSemana <> drC.Tipo) Then
                     'Aquí ya estoy en T2
                     ContLineas += 1
-                    DtLi.axgx(ContLineas, SqlHelper.FechaMinima(), TotalPorFechaT1, TotalTicketsPorFechaT1, TerminalAnt, 0, 0, 0, 0, 0, 0, 0, DiaSemana, 0, 0, 0, 0, NumInicial, NumFinal, MensajeFinTicket, "", "", "", "", "", "", "")
+                    DtLi.axgx(ContLineas, zSQL.FechaMinima(), TotalPorFechaT1, TotalTicketsPorFechaT1, TerminalAnt, 0, 0, 0, 0, 0, 0, 0, DiaSemana, 0, 0, 0, 0, NumInicial, NumFinal, MensajeFinTicket, "", "", "", "", "", "", "")
                     TotalPorFechaT1 = 0
                     TotalTicketsPorFechaT1 = 0
                     ' The new group starts from the current row, whose amounts are added below.
@@ -217,7 +217,7 @@ Partial Public Class SalesReports
                     For i = 0 To 99
                         If TotalesIvasT1(i) <> 0 Then
                             ContLineasIVAS = ContLineasIVAS + 1
-                            DtIvas.axgc(ContLineasIVAS, SqlHelper.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
+                            DtIvas.axgc(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
                         End If
                     Next
                     For i = 0 To 99
@@ -342,7 +342,7 @@ Partial Public Class SalesReports
             If TerminalAnt > 0 AndAlso DiaSemana > 0 Then
                 'Aquí ya estoy en T2
                 ContLineas += 1
-                DtLi.axgx(ContLineas, SqlHelper.FechaMinima(), TotalPorFechaT1, TotalTicketsPorFechaT1, TerminalAnt, 0, 0, 0, 0, 0, 0, 0, DiaSemana, 0, 0, 0, 0, NumInicial, NumFinal, MensajeFinTicket, "", "", "", "", "", "", "")
+                DtLi.axgx(ContLineas, zSQL.FechaMinima(), TotalPorFechaT1, TotalTicketsPorFechaT1, TerminalAnt, 0, 0, 0, 0, 0, 0, 0, DiaSemana, 0, 0, 0, 0, NumInicial, NumFinal, MensajeFinTicket, "", "", "", "", "", "", "")
                 TotalPorFechaT1 = 0
                 TotalTicketsPorFechaT1 = 0
                 NumInicial = ""
@@ -350,7 +350,7 @@ Partial Public Class SalesReports
                 For i = 0 To 99
                     If TotalesIvasT1(i) <> 0 Then
                         ContLineasIVAS = ContLineasIVAS + 1
-                        DtIvas.axgc(ContLineasIVAS, SqlHelper.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
+                        DtIvas.axgc(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
                     End If
                 Next
                 For i = 0 To 99
@@ -436,7 +436,7 @@ Partial Public Class SalesReports
                         End If
 
                         IncrementarContado += Importes(C)
-                        dtF.axfs(C, SqlHelper.FechaMinima(), FormasPago(C), Importes(C), 0, 0, 0, 0, Ticket(C), "", "", 0)
+                        dtF.axfs(C, zSQL.FechaMinima(), FormasPago(C), Importes(C), 0, 0, 0, 0, Ticket(C), "", "", 0)
                     End If
                 Next
                 ' With no code 1 among the closing methods, a cash line is still written carrying
@@ -448,7 +448,7 @@ Partial Public Class SalesReports
                     Importes(1) = total
                     'SI es de contado  lo incrementaremos con la diferencia de caja
                     IncrementarContado += Importes(1)
-                    dtF.axfs(C, SqlHelper.FechaMinima(), 1, Importes(1), 0, 0, 0, 0, Ticket(1), "", "", 0)
+                    dtF.axfs(C, zSQL.FechaMinima(), 1, Importes(1), 0, 0, 0, 0, Ticket(1), "", "", 0)
                 End If
             Next
 
@@ -463,7 +463,7 @@ Partial Public Class SalesReports
                     If CodigosFormasPagoCaja(C) = dr3.Numerico1 Then
                         ImporteDiferencia = TotalesFormasPagoCaja(C) - dr3.Numerico2
                         cont = cont + 1
-                        dtDescuadres.axfs(cont, SqlHelper.FechaMinima(), CodigosFormasPagoCaja(C), ImporteDiferencia, 0, 0, 0, 0, FormasPagoCaja(C), "", "", 0)
+                        dtDescuadres.axfs(cont, zSQL.FechaMinima(), CodigosFormasPagoCaja(C), ImporteDiferencia, 0, 0, 0, 0, FormasPagoCaja(C), "", "", 0)
                         CodigosFormasPagoCaja(C) = 0
                     End If
                 Next
@@ -475,7 +475,7 @@ Partial Public Class SalesReports
                 If CodigosFormasPagoCaja(C) > 0 Then
                     ImporteDiferencia = TotalesFormasPagoCaja(C)
                     cont = cont + 1
-                    dtDescuadres.axfs(cont, SqlHelper.FechaMinima(), CodigosFormasPagoCaja(C), ImporteDiferencia, 0, 0, 0, 0, FormasPagoCaja(C), "", "", 0)
+                    dtDescuadres.axfs(cont, zSQL.FechaMinima(), CodigosFormasPagoCaja(C), ImporteDiferencia, 0, 0, 0, 0, FormasPagoCaja(C), "", "", 0)
                 End If
             Next
 

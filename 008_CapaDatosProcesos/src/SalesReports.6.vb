@@ -45,7 +45,7 @@ Partial Public Class SalesReports
                     ' INum and VIva are not reset in this method, so numbering continues from
                     ' their current values.
                     INum = INum + 1
-                    DtInfGeneral.AxGx(INum, SqlHelper.FechaMinima, K, L, Terminal,
+                    DtInfGeneral.AxGx(INum, zSQL.FechaMinima, K, L, Terminal,
                                       TotalArqueo, 0, 0, 0, 0, 0, 0, LineasGrabadas, 0, 0, 0, 0,
                                       PrimerDocumento, UltimoDocumento, Descripcion, "", "", "", "", "", "", "")
                     K = 0
@@ -58,7 +58,7 @@ Partial Public Class SalesReports
                             ' CInt rounds the cash total to a whole number using banker's
                             ' rounding, so 12.5 becomes 12 and 13.5 becomes 14.
                             DtIVADinamico.AxGc(VIva, _
-                            SqlHelper.FechaMinima, IVA(U), _
+                            zSQL.FechaMinima, IVA(U), _
                             TotalBase(U), TotalImporteIVA(U), _
                             LineasGrabadas, CInt(TotalArqueo), _
                             0, Vgcomun, "", "", Terminal)
@@ -171,7 +171,7 @@ Partial Public Class SalesReports
             ' empty table writes nothing.
             If Terminal > 0 AndAlso LineasGrabadas > 0 Then
                 INum = INum + 1
-                DtInfGeneral.AxGx(INum, SqlHelper.FechaMinima, K, L, Terminal,
+                DtInfGeneral.AxGx(INum, zSQL.FechaMinima, K, L, Terminal,
                                   TotalArqueo, 0, 0, 0, 0, 0, 0, LineasGrabadas, 0, 0, 0, 0, PrimerDocumento, UltimoDocumento,
                                   Descripcion, "", "", "", "", "", "", "")
                 K = 0
@@ -182,7 +182,7 @@ Partial Public Class SalesReports
                 For U = 0 To 99
                     If TotalBase(U) <> 0 Then
                         VIva = VIva + 1
-                        DtIVADinamico.AxGc(VIva, SqlHelper.FechaMinima, IVA(U), TotalBase(U), TotalImporteIVA(U), LineasGrabadas, CInt(TotalArqueo), 0, Vgcomun, "", "", Terminal)
+                        DtIVADinamico.AxGc(VIva, zSQL.FechaMinima, IVA(U), TotalBase(U), TotalImporteIVA(U), LineasGrabadas, CInt(TotalArqueo), 0, Vgcomun, "", "", Terminal)
                     End If
                 Next
                 For U = 0 To 99
@@ -232,7 +232,7 @@ Partial Public Class SalesReports
                     For I = 1 To 99
                         If FormaPago(I) > 0 Then
                             CaptaDivisas = CaptaDivisas + 1
-                            DtInfTel.AxFs(CaptaDivisas, SqlHelper.FechaMinima,
+                            DtInfTel.AxFs(CaptaDivisas, zSQL.FechaMinima,
                                       NumOperaciones(I), Importe(I), FormaPago(I),
                                       0, 0, 0, Descripcion(I), " ", " ", ElIndice)
                         End If
@@ -274,7 +274,7 @@ Partial Public Class SalesReports
             For I = 1 To 99
                 If FormaPago(I) > 0 Then
                     CaptaDivisas = CaptaDivisas + 1
-                    DtInfTel.AxFs(CaptaDivisas, SqlHelper.FechaMinima,
+                    DtInfTel.AxFs(CaptaDivisas, zSQL.FechaMinima,
                               NumOperaciones(I), Importe(I), FormaPago(I),
                               0, 0, 0, Descripcion(I), " ", " ", ElIndice)
                 End If
@@ -298,7 +298,7 @@ Partial Public Class SalesReports
                     For I = 1 To 99
                         If FormaPago(I) > 0 Then
                             CaptaDivisas = CaptaDivisas + 1
-                            DtInfTel.AxFs(CaptaDivisas, SqlHelper.FechaMinima,
+                            DtInfTel.AxFs(CaptaDivisas, zSQL.FechaMinima,
                                       NumOperaciones(I), Importe(I), FormaPago(I),
                                       0, 0, 0, Descripcion(I), " ", " ", ElIndice)
                         End If
@@ -320,7 +320,7 @@ Partial Public Class SalesReports
             For I = 1 To 99
                 If FormaPago(I) > 0 Then
                     CaptaDivisas = CaptaDivisas + 1
-                    DtInfTel.AxFs(CaptaDivisas, SqlHelper.FechaMinima,
+                    DtInfTel.AxFs(CaptaDivisas, zSQL.FechaMinima,
                               NumOperaciones(I), Importe(I), FormaPago(I),
                               0, 0, 9, Descripcion(I), " ", " ", ElIndice)
                 End If
@@ -416,7 +416,7 @@ Partial Public Class SalesReports
                         ' 5,0,0,0,0 and 0,0,2,0,0. Linea is zeroed after every write so units
                         ' never carry into the next row.
                         Linea(lcindex) = Fila1.Uni
-                        tabla.AxGx(NumeroLineas, SqlHelper.FechaMinima,
+                        tabla.AxGx(NumeroLineas, zSQL.FechaMinima,
                                     Linea(0), Linea(1), Linea(2), Linea(3), Linea(4), Fila1.Departamento, Fila1.PLU,
                                     0, 0, 0, 0, 0, 0, 0, 0,
                                     NomDepar, Descripcion, "", "", "", "", "", "", "", "")
@@ -456,7 +456,7 @@ Partial Public Class SalesReports
                         End If
 
                         Linea(lcindex) = Fila1.Uni
-                        tabla.AxGx(NumeroLineas, SqlHelper.FechaMinima,
+                        tabla.AxGx(NumeroLineas, zSQL.FechaMinima,
                                     Linea(0), Linea(1), Linea(2), Linea(3), Linea(4),
                                     Fila1.Departamento_Aux_Combinado, Fila1.PLU_Aux_Combinado, 0, 0, 0, 0, 0, 0, 0, 0, NomDepar, Descripcion,
                                     "", "", "", "", "", "", "", "")

@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On
 Imports System.Data.SqlClient
-Imports SqlHelper
+Imports CapaUtil.zSQL
 Imports CapaDatos.DsDocumentos
 
 Partial Public Class SalesReports

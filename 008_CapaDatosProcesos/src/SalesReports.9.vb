@@ -126,7 +126,7 @@ Partial Public Class SalesReports
                 rwTickets.Forma_Pago = 0
 
                 Dim lista2() As DataRow
-                lista2 = frmFormasPago.Select("Serie = " & SqlHelper.Cadena(rwTickets.Serie) & " AND Numero = " & rwTickets.Numero & " AND Linea = 1")
+                lista2 = frmFormasPago.Select("Serie = " & zSQL.Cadena(rwTickets.Serie) & " AND Numero = " & rwTickets.Numero & " AND Linea = 1")
 
                 Dim j As Integer
 
@@ -155,7 +155,7 @@ Partial Public Class SalesReports
 
 
                 Dim lista202() As DataRow
-                lista202 = frmFormasPago.Select("Serie = " & SqlHelper.Cadena(rwFacturas.Serie) & " AND Numero = " & rwFacturas.Numero & " AND Linea = 1")
+                lista202 = frmFormasPago.Select("Serie = " & zSQL.Cadena(rwFacturas.Serie) & " AND Numero = " & rwFacturas.Numero & " AND Linea = 1")
 
                 Dim q As Integer
 
@@ -181,7 +181,7 @@ Partial Public Class SalesReports
                 Dim lista222() As DataRow
                 Dim z As Integer
 
-                lista222 = frmFormasPago.Select("Serie = " & SqlHelper.Cadena(rwFacAlb.Serie) & " AND Numero = " & rwFacAlb.Numero & " AND Linea = 1")
+                lista222 = frmFormasPago.Select("Serie = " & zSQL.Cadena(rwFacAlb.Serie) & " AND Numero = " & rwFacAlb.Numero & " AND Linea = 1")
 
                 For z = 0 To lista222.Length - 1
                     rwFormasPago = CType(lista222(z), DsInformesPuente.DtFormasPagoNuevoRow)
@@ -208,7 +208,7 @@ Partial Public Class SalesReports
                 Dim lista232() As DataRow
                 Dim z2 As Integer
 
-                lista232 = frmFormasPago.Select("Serie = " & SqlHelper.Cadena(rwFacRec.Serie) & " AND Numero = " & rwFacRec.Numero & " AND Linea = 1")
+                lista232 = frmFormasPago.Select("Serie = " & zSQL.Cadena(rwFacRec.Serie) & " AND Numero = " & rwFacRec.Numero & " AND Linea = 1")
 
                 For z2 = 0 To lista232.Length - 1
                     rwFormasPago = CType(lista232(z2), DsInformesPuente.DtFormasPagoNuevoRow)
@@ -232,7 +232,7 @@ Partial Public Class SalesReports
                 Dim lista242() As DataRow
                 Dim z2 As Integer
 
-                lista242 = frmFormasPago.Select("Serie = " & SqlHelper.Cadena(rwAlbaran.Serie) & " AND Numero = " & rwAlbaran.Numero & " AND Linea = 1")
+                lista242 = frmFormasPago.Select("Serie = " & zSQL.Cadena(rwAlbaran.Serie) & " AND Numero = " & rwAlbaran.Numero & " AND Linea = 1")
 
                 For z2 = 0 To lista242.Length - 1
                     rwFormasPago = CType(lista242(z2), DsInformesPuente.DtFormasPagoNuevoRow)

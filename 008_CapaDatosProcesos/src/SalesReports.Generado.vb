@@ -132,7 +132,7 @@ Public Class VatBreakdownReport
                     Serie = ""
                     ' Each group is one operation type, one terminal and one day. Its rates,
                     ' bases, amounts and document range make up one set of report rows.
-                    For Each DrDOC In DtDocumentos.Select("Terminal = " & aTerminales(IdTer) & " AND Fecha = " & SqlHelper.FechaMem(aFechas(IdFecha)) & " AND Tipo = " & Operacion(IdentificadorOP))
+                    For Each DrDOC In DtDocumentos.Select("Terminal = " & aTerminales(IdTer) & " AND Fecha = " & zSQL.FechaMem(aFechas(IdFecha)) & " AND Tipo = " & Operacion(IdentificadorOP))
                         TotalDocumento = TotalDocumento + DrDOC.Total_Documento
 
                         If DrDOC.Base1 <> 0 Then
@@ -280,7 +280,7 @@ Public Class VatBreakdownReport
         For IdentificadorOP1 = 1 To 2
             For IdTer = 0 To TTerminal
                 For IdFecha = 0 To TFecha
-                    For Each Linea In DtFormasPagoNuevo.Select("Terminal = " & aTerminales(IdTer) & " AND Fecha = " & SqlHelper.FechaMem(aFechas(IdFecha)) & " AND Tipo = " & Operacion(IdentificadorOP1))
+                    For Each Linea In DtFormasPagoNuevo.Select("Terminal = " & aTerminales(IdTer) & " AND Fecha = " & zSQL.FechaMem(aFechas(IdFecha)) & " AND Tipo = " & Operacion(IdentificadorOP1))
                         ' The payment form code is used as the array index, so it must lie within
                         ' 0 to 99. A code of 0 would be merged into the pending-collection slot.
                         vFormasPago(Linea.Forma_Pago) = Linea.Forma_Pago
@@ -288,7 +288,7 @@ Public Class VatBreakdownReport
                         vCobros(Linea.Forma_Pago) += 1
                         TotalImporteFP += Linea.Importe_Pago
                     Next
-                    For Each DrDOC In DtDocumentos.Select("Terminal = " & aTerminales(IdTer) & " AND Fecha = " & SqlHelper.FechaMem(aFechas(IdFecha)) & " AND Tipo = " & Operacion(IdentificadorOP1))
+                    For Each DrDOC In DtDocumentos.Select("Terminal = " & aTerminales(IdTer) & " AND Fecha = " & zSQL.FechaMem(aFechas(IdFecha)) & " AND Tipo = " & Operacion(IdentificadorOP1))
                         TotalDoc += DrDOC.Total_Con_Propina
                         If DrDOC.Propina <> 0 Then
                             ImportePropina += DrDOC.Propina

@@ -240,7 +240,7 @@ Public Class SalesReports2
                 ' till units and base, invoiced cost, till cost. Reordering them moves figures
                 ' into other report fields.
                 Tg.Rows.Add( _
-                    pre, SqlHelper.FechaMinima, TgiAl(Rep), _
+                    pre, zSQL.FechaMinima, TgiAl(Rep), _
                     TotUds, ImporteC, VolumenT, ImporteT, VolumenV, ImporteV, CosteT, TotComp, _
                     0, _
                     0, 0, 0, 0, 0, 0, _
@@ -418,7 +418,7 @@ Public Class SalesReports2
                 ' Only the combined units and net amount are filled. The other numeric columns
                 ' stay zero.
                 Tg.Rows.Add( _
-                    pre, SqlHelper.FechaMinima, TgiAl(Rep), _
+                    pre, zSQL.FechaMinima, TgiAl(Rep), _
                     VolumenT, ImporteT, 0, 0, 0, 0, 0, 0, _
                     0, _
                     0, 0, 0, 0, 0, 0, _

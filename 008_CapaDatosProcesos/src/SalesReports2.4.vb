@@ -209,7 +209,7 @@ Partial Public Class SalesReports2
                     ' Numerico5 and Numerico6 the amounts, Numerico7 and Numerico8 the deviations,
                     ' and Cadena1 the description. The merge and the copies below read the row
                     ' back by these columns.
-                    dtProcesar.AddGeneralRow(Numeros, SqlHelper.FechaMinima(), MatrizPLU(aux), Periodo1Unidades, Periodo2Unidades, 0, Periodo1Total, Periodo2Total, DiferenciaUnidades, DiferenciaImporte, 0, 0, 0, 0, 0, 0, 0, MatrizDescripcion(aux), "", "", "", "", "", "", "", "", "")
+                    dtProcesar.AddGeneralRow(Numeros, zSQL.FechaMinima(), MatrizPLU(aux), Periodo1Unidades, Periodo2Unidades, 0, Periodo1Total, Periodo2Total, DiferenciaUnidades, DiferenciaImporte, 0, 0, 0, 0, 0, 0, 0, MatrizDescripcion(aux), "", "", "", "", "", "", "", "", "")
                 End If
                 ImporteIva = 0
                 Periodo1Total = 0
@@ -364,7 +364,7 @@ Partial Public Class SalesReports2
                         End If
 
                         Numeros += 1
-                        dtProcesar.AddGeneralRow(Numeros, SqlHelper.FechaMinima(), MatrizPLU(aux), Periodo1Unidades, Periodo2Unidades, 0, Periodo1Total, Periodo2Total, DiferenciaUnidades, DiferenciaImporte, 0, 0, 0, 0, 0, 0, 0, MatrizDescripcion(aux), "", "", "", "", "", "", "", "", "")
+                        dtProcesar.AddGeneralRow(Numeros, zSQL.FechaMinima(), MatrizPLU(aux), Periodo1Unidades, Periodo2Unidades, 0, Periodo1Total, Periodo2Total, DiferenciaUnidades, DiferenciaImporte, 0, 0, 0, 0, 0, 0, 0, MatrizDescripcion(aux), "", "", "", "", "", "", "", "", "")
 
                     End If
                 End If
@@ -458,7 +458,7 @@ Partial Public Class SalesReports2
                 ' These rows stay outside dtProcesar until all merging is done, so a combined
                 ' entry never merges with the plain row of the same code. Acumulador numbers only
                 ' this table, and the copy below renumbers the rows with Numeros.
-                dtHojaFacturado.AddGeneralRow(Acumulador, SqlHelper.FechaMinima(), MatrizPLU(aux), Periodo1Unidades, Periodo2Unidades, 0, Periodo1Total, Periodo2Total, DiferenciaUnidades, DiferenciaImporte, 0, 0, 0, 0, 0, 0, 0, MatrizDescripcion(aux), "", "", "", "", "", "", "", "", "")
+                dtHojaFacturado.AddGeneralRow(Acumulador, zSQL.FechaMinima(), MatrizPLU(aux), Periodo1Unidades, Periodo2Unidades, 0, Periodo1Total, Periodo2Total, DiferenciaUnidades, DiferenciaImporte, 0, 0, 0, 0, 0, 0, 0, MatrizDescripcion(aux), "", "", "", "", "", "", "", "", "")
 
                 Periodo1Unidades = 0
                 Periodo2Unidades = 0
@@ -540,7 +540,7 @@ Partial Public Class SalesReports2
                 End If
 
                 Acumulador += 1
-                dtHojaTicket.AddGeneralRow(Acumulador, SqlHelper.FechaMinima(), MatrizPLU(aux), Periodo1Unidades, Periodo2Unidades, 0, Periodo1Total, Periodo2Total, DiferenciaUnidades, DiferenciaImporte, 0, 0, 0, 0, 0, 0, 0, MatrizDescripcion(aux), "", "", "", "", "", "", "", "", "")
+                dtHojaTicket.AddGeneralRow(Acumulador, zSQL.FechaMinima(), MatrizPLU(aux), Periodo1Unidades, Periodo2Unidades, 0, Periodo1Total, Periodo2Total, DiferenciaUnidades, DiferenciaImporte, 0, 0, 0, 0, 0, 0, 0, MatrizDescripcion(aux), "", "", "", "", "", "", "", "", "")
 
                 Periodo1Unidades = 0
                 Periodo2Unidades = 0
@@ -556,7 +556,7 @@ Partial Public Class SalesReports2
                 Numeros += 1
                 ' Numeros carries on from the earlier rows, so numbering stays continuous across
                 ' plain, combined base and combined auxiliary rows.
-                dtProcesar.AddGeneralRow(Numeros, SqlHelper.FechaMinima(), filaGeneral.Numerico1, filaGeneral.Numerico2, filaGeneral.Numerico3, 0, filaGeneral.Numerico5, filaGeneral.Numerico6, filaGeneral.Numerico7, filaGeneral.Numerico8, 0, 0, 0, 0, 0, 0, 0, filaGeneral.Cadena1, "", "", "", "", "", "", "", "", "")
+                dtProcesar.AddGeneralRow(Numeros, zSQL.FechaMinima(), filaGeneral.Numerico1, filaGeneral.Numerico2, filaGeneral.Numerico3, 0, filaGeneral.Numerico5, filaGeneral.Numerico6, filaGeneral.Numerico7, filaGeneral.Numerico8, 0, 0, 0, 0, 0, 0, 0, filaGeneral.Cadena1, "", "", "", "", "", "", "", "", "")
             Next
 
 
@@ -564,7 +564,7 @@ Partial Public Class SalesReports2
             For Each filaGeneral In dtHojaTicket.Select("", "Numerico1")
                 'Lo sumamos a la cadena que va imprimir 
                 Numeros += 1
-                dtProcesar.AddGeneralRow(Numeros, SqlHelper.FechaMinima(), filaGeneral.Numerico1, filaGeneral.Numerico2, filaGeneral.Numerico3, 0, filaGeneral.Numerico5, filaGeneral.Numerico6, filaGeneral.Numerico7, filaGeneral.Numerico8, 0, 0, 0, 0, 0, 0, 0, filaGeneral.Cadena1, "", "", "", "", "", "", "", "", "")
+                dtProcesar.AddGeneralRow(Numeros, zSQL.FechaMinima(), filaGeneral.Numerico1, filaGeneral.Numerico2, filaGeneral.Numerico3, 0, filaGeneral.Numerico5, filaGeneral.Numerico6, filaGeneral.Numerico7, filaGeneral.Numerico8, 0, 0, 0, 0, 0, 0, 0, filaGeneral.Cadena1, "", "", "", "", "", "", "", "", "")
             Next
 
             AsignarParametro("TieneFacturacion", AppConfiguration.TieneFacturacion(), True)

@@ -170,7 +170,7 @@ Partial Public Class SalesReports3
                                 Importe_Salida = 0
                                 Impresion.EscribirTexto(" ")
                                 'SACAMOS EMPLEADO CON EL TURNO
-                                sConsultaSQL = "Numerico1 = " & Arr_Terminal(Terminal) & " AND Fecha = " & SqlHelper.FechaMem(FechaAnt) & " AND Numerico2 = " & TotalTurnos
+                                sConsultaSQL = "Numerico1 = " & Arr_Terminal(Terminal) & " AND Fecha = " & zSQL.FechaMem(FechaAnt) & " AND Numerico2 = " & TotalTurnos
                                 dRowsTemp = TotalesGeneral1.Select(sConsultaSQL)
                                 For Each rGen In dRowsTemp
                                     ' Numerico3 = 0 means no closing employee is stored. In that
@@ -211,7 +211,7 @@ Partial Public Class SalesReports3
 
                                 'sacamos el empleado con el turno
 
-                                sConsultaSQL = "Numerico1 = " & Arr_Terminal(Terminal) & " AND Fecha = " & SqlHelper.FechaMem(FechaAnt) & " AND Numerico2 = " & TotalTurnos
+                                sConsultaSQL = "Numerico1 = " & Arr_Terminal(Terminal) & " AND Fecha = " & zSQL.FechaMem(FechaAnt) & " AND Numerico2 = " & TotalTurnos
                                 dRowsTemp = TotalesGeneral1.Select(sConsultaSQL)
                                 For Each rGen In dRowsTemp
                                     If rGen.Numerico3 = 0 Then
@@ -296,7 +296,7 @@ Partial Public Class SalesReports3
                     Importe_Entrada = 0
                     Importe_Salida = 0
                     Impresion.EscribirTexto(" ")
-                    sConsultaSQL = "Numerico1 = " & Arr_Terminal(Terminal) & " AND Fecha = " & SqlHelper.FechaMem(FechaAnt) & " AND Numerico2 = " & TotalTurnos
+                    sConsultaSQL = "Numerico1 = " & Arr_Terminal(Terminal) & " AND Fecha = " & zSQL.FechaMem(FechaAnt) & " AND Numerico2 = " & TotalTurnos
                     dRowsTemp = TotalesGeneral1.Select(sConsultaSQL)
                     For Each rGen In dRowsTemp
                         If rGen.Numerico3 = 0 Then

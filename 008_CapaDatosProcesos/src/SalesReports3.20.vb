@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
                         ' Slots whose bases add up to zero are not written.
                         If Not bas_array_tot_cli(i) = 0 Then
                             nElementosVarios += 1
-                            Dbug.AddIvaRow(nElementosVarios, SqlHelper.FechaMinima(), iva_array_tot_cli(i), bas_array_tot_cli(i), imp_array_tot_cli(i), 0, 0, 0, " ", " ", "  ", terminal)
+                            Dbug.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(i), bas_array_tot_cli(i), imp_array_tot_cli(i), 0, 0, 0, " ", " ", "  ", terminal)
                         End If
                     Next
                     For i = 0 To 99
@@ -191,7 +191,7 @@ Partial Public Class SalesReports3
                 For ii = 0 To 99
                     If Not bas_array_tot_cli(ii) = 0 Then
                         nElementosVarios += 1
-                        Dbug.AddIvaRow(nElementosVarios, SqlHelper.FechaMinima(), iva_array_tot_cli(ii), bas_array_tot_cli(ii), imp_array_tot_cli(ii), 0, 0, 0, " ", " ", " ", terminal)
+                        Dbug.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(ii), bas_array_tot_cli(ii), imp_array_tot_cli(ii), 0, 0, 0, " ", " ", " ", terminal)
                     End If
                 Next
             End If
@@ -249,7 +249,7 @@ Partial Public Class SalesReports3
                             nElementosVarios += 1
                             ' The label is the translated text followed by the rate, for example
                             ' text & "21%". Terminal 0 marks a summary row.
-                            DbugDos.AddIvaRow(nElementosVarios, SqlHelper.FechaMinima(), iva_array_tot_cli(FilaArrays), bas_array_tot_cli(FilaArrays), imp_array_tot_cli(FilaArrays), 0, 0, 0, Traducs.Traducs.Traduc(1384) & iva_array_tot_cli(FilaArrays).ToString & "%", " ", " ", 0D)
+                            DbugDos.AddIvaRow(nElementosVarios, zSQL.FechaMinima(), iva_array_tot_cli(FilaArrays), bas_array_tot_cli(FilaArrays), imp_array_tot_cli(FilaArrays), 0, 0, 0, Traducs.Traducs.Traduc(1384) & iva_array_tot_cli(FilaArrays).ToString & "%", " ", " ", 0D)
                         End If
                     Next
                 End If

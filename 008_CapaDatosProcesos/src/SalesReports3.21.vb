@@ -110,7 +110,7 @@ Partial Public Class SalesReports3
 				serieAnterior = ""
 				' Rows of the day come ordered by Serie, so each series forms one contiguous run
 				' and a change of Serie closes the previous one.
-				For Each fila In azdt.Select(campoFecha & " = " & SqlHelper.FechaMem(fechas(nFecha)), "Serie")
+				For Each fila In azdt.Select(campoFecha & " = " & zSQL.FechaMem(fechas(nFecha)), "Serie")
 					' The current receipt is added before the break checks. A break resets
 					' acumulado to this receipt's total, so it counts toward the group it starts.
 					acumulado += fila.Total_Documento
@@ -448,7 +448,7 @@ Partial Public Class SalesReports3
 			For t1 = 0 To 99
 				If usados(t1) = True Then
 					' Summary rows carry FechaMinima instead of a real date.
-					azdu.axgc(t1, SqlHelper.FechaMinima, porcentajes(t1), bases(t1), cuotas(t1), 0, 0, 0, " ", " ", " ", terminalResumen)
+					azdu.axgc(t1, zSQL.FechaMinima, porcentajes(t1), bases(t1), cuotas(t1), 0, 0, 0, " ", " ", " ", terminalResumen)
 				End If
 			Next
 

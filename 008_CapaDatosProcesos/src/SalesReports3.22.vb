@@ -88,7 +88,7 @@ Partial Public Class SalesReports3
                     If oDtGeneral.Numero_Documento <> numeroDocAnterior Then
                         If numeroDocAnterior <> "" Then
                             iRegistro = iRegistro + 1
-                            tablaGeneral.AddGeneralRow(iRegistro, CapaUtil.SqlHelper.FechaMinima, oMesa, oEmpleado_Cierre, oComensales, oTotalDocumento, dImportePrecio, dImporteCoste, 0, 0, 0, 0, 0, 0, 0, 0, 0, numeroDocAnterior, "", "", "", "", "", "", "", "", "")
+                            tablaGeneral.AddGeneralRow(iRegistro, CapaUtil.zSQL.FechaMinima, oMesa, oEmpleado_Cierre, oComensales, oTotalDocumento, dImportePrecio, dImporteCoste, 0, 0, 0, 0, 0, 0, 0, 0, 0, numeroDocAnterior, "", "", "", "", "", "", "", "", "")
                             dImportePrecio = 0
                             dImporteCoste = 0
                         End If
@@ -118,7 +118,7 @@ Partial Public Class SalesReports3
             ' passed the table check, no row is added.
             If numeroDocAnterior <> "" Then
                 iRegistro = iRegistro + 1
-                tablaGeneral.AddGeneralRow(iRegistro, CapaUtil.SqlHelper.FechaMinima, oMesa, oEmpleado_Cierre, oComensales, oTotalDocumento, dImportePrecio, dImporteCoste, 0, 0, 0, 0, 0, 0, 0, 0, 0, numeroDocAnterior, "", "", "", "", "", "", "", "", "")
+                tablaGeneral.AddGeneralRow(iRegistro, CapaUtil.zSQL.FechaMinima, oMesa, oEmpleado_Cierre, oComensales, oTotalDocumento, dImportePrecio, dImporteCoste, 0, 0, 0, 0, 0, 0, 0, 0, 0, numeroDocAnterior, "", "", "", "", "", "", "", "", "")
                 dImportePrecio = 0
                 dImporteCoste = 0
             End If

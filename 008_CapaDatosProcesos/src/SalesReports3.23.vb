@@ -33,8 +33,8 @@ Partial Public Class SalesReports3
 
             ' Both ends of the employee range are inclusive, and the same range filters the lines
             ' below.
-            zWhereCamareros = "Codigo" & " >= " & SqlHelper.Numero(zEmpleadoInicial) & " AND " & _
-                                      "Codigo" & " <= " & SqlHelper.Numero(zEmpleadoFinal)
+            zWhereCamareros = "Codigo" & " >= " & zSQL.Numero(zEmpleadoInicial) & " AND " & _
+                                      "Codigo" & " <= " & zSQL.Numero(zEmpleadoFinal)
 
             'camareros
             Ta.FillMasivo(zCam, "*", "Camareros", zWhereCamareros, "Codigo", False, True, "")
@@ -51,8 +51,8 @@ Partial Public Class SalesReports3
                                    "Documentos_Lineas.Terminal <= " & ParametroSQL("TerminalFinal") & " AND " & _
                                    "Documentos_Lineas.Fecha >= " & ParametroSQL("FechaInicial") & " AND " & _
                                    "Documentos_Lineas.Fecha <= " & ParametroSQL("FechaFinal") & " AND " & _
-                                    "Documentos_Lineas.Empleado >= " & SqlHelper.Numero(zEmpleadoInicial) & " AND " & _
-                                    "Documentos_Lineas.Empleado <= " & SqlHelper.Numero(zEmpleadoFinal)
+                                    "Documentos_Lineas.Empleado >= " & zSQL.Numero(zEmpleadoInicial) & " AND " & _
+                                    "Documentos_Lineas.Empleado <= " & zSQL.Numero(zEmpleadoFinal)
 
                 Else
                     zWhereLineas = "Documentos_Lineas.Tipo <> 4 AND " & _
@@ -61,8 +61,8 @@ Partial Public Class SalesReports3
                                     "Documentos_Lineas.Fecha >= " & ParametroSQL("FechaInicial") & " AND " & _
                                     "Documentos_Lineas.Fecha <= " & ParametroSQL("FechaFinal") & " AND " & _
                                     "Documentos_Lineas.Turno = " & ParametroSQL("Turno") & " AND " & _
-                                     "Documentos_Lineas.Empleado >= " & SqlHelper.Numero(zEmpleadoInicial) & " AND " & _
-                                     "Documentos_Lineas.Empleado <= " & SqlHelper.Numero(zEmpleadoFinal)
+                                     "Documentos_Lineas.Empleado >= " & zSQL.Numero(zEmpleadoInicial) & " AND " & _
+                                     "Documentos_Lineas.Empleado <= " & zSQL.Numero(zEmpleadoFinal)
                 End If
 
 
@@ -82,16 +82,16 @@ Partial Public Class SalesReports3
                     zWhereLineas = "Documentos_Lineas.Tipo <> 4 AND" & zWhereTerminales & "AND " &
                                    "Documentos_Lineas.Fecha >= " & ParametroSQL("FechaInicial") & " AND " & _
                                    "Documentos_Lineas.Fecha <= " & ParametroSQL("FechaFinal") & " AND " & _
-                                   "Documentos_Lineas.Empleado >= " & SqlHelper.Numero(zEmpleadoInicial) & " AND " & _
-                                   "Documentos_Lineas.Empleado <= " & SqlHelper.Numero(zEmpleadoFinal)
+                                   "Documentos_Lineas.Empleado >= " & zSQL.Numero(zEmpleadoInicial) & " AND " & _
+                                   "Documentos_Lineas.Empleado <= " & zSQL.Numero(zEmpleadoFinal)
 
                 Else
                     zWhereLineas = "Documentos_Lineas.Tipo <> 4 AND" & zWhereTerminales & "AND " &
                                    "Documentos_Lineas.Fecha >= " & ParametroSQL("FechaInicial") & " AND " & _
                                    "Documentos_Lineas.Fecha <= " & ParametroSQL("FechaFinal") & " AND " & _
                                    "Documentos_Lineas.Turno = " & ParametroSQL("Turno") & " AND " & _
-                                    "Documentos_Lineas.Empleado >= " & SqlHelper.Numero(zEmpleadoInicial) & " AND " & _
-                                    "Documentos_Lineas.Empleado <= " & SqlHelper.Numero(zEmpleadoFinal)
+                                    "Documentos_Lineas.Empleado >= " & zSQL.Numero(zEmpleadoInicial) & " AND " & _
+                                    "Documentos_Lineas.Empleado <= " & zSQL.Numero(zEmpleadoFinal)
                 End If
             End If
 
@@ -105,15 +105,15 @@ Partial Public Class SalesReports3
                     zWhereLineas = "Documentos_Lineas.Tipo <> 4 AND" & zWhereProductos & "AND " &
                                    "Documentos_Lineas.Fecha >= " & ParametroSQL("FechaInicial") & " AND " & _
                                    "Documentos_Lineas.Fecha <= " & ParametroSQL("FechaFinal") & " AND " & _
-                                   "Documentos_Lineas.Empleado >= " & SqlHelper.Numero(zEmpleadoInicial) & " AND " & _
-                                   "Documentos_Lineas.Empleado <= " & SqlHelper.Numero(zEmpleadoFinal)
+                                   "Documentos_Lineas.Empleado >= " & zSQL.Numero(zEmpleadoInicial) & " AND " & _
+                                   "Documentos_Lineas.Empleado <= " & zSQL.Numero(zEmpleadoFinal)
                 Else
                     zWhereLineas = "Documentos_Lineas.Tipo <> 4 AND" & zWhereProductos & "AND " &
                                    "Documentos_Lineas.Fecha >= " & ParametroSQL("FechaInicial") & " AND " & _
                                    "Documentos_Lineas.Fecha <= " & ParametroSQL("FechaFinal") & " AND " & _
                                    "Documentos_Lineas.Turno = " & ParametroSQL("Turno") & " AND " & _
-                                    "Documentos_Lineas.Empleado >= " & SqlHelper.Numero(zEmpleadoInicial) & " AND " & _
-                                    "Documentos_Lineas.Empleado <= " & SqlHelper.Numero(zEmpleadoFinal)
+                                    "Documentos_Lineas.Empleado >= " & zSQL.Numero(zEmpleadoInicial) & " AND " & _
+                                    "Documentos_Lineas.Empleado <= " & zSQL.Numero(zEmpleadoFinal)
                 End If
             End If
 
@@ -268,7 +268,7 @@ Partial Public Class SalesReports3
                             zImporteComision = (zTotalPrecioData * zPorComision) / 100
                             ' The first argument is the index in the current pass's list, and it
                             ' starts again at 0 in the auxiliary pass.
-                            azdz.axgx(i, SqlHelper.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
+                            azdz.axgx(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
 
                         End If
 
@@ -408,7 +408,7 @@ Partial Public Class SalesReports3
 
                         If zProdComision = True And zPorComision > 0 Then
                             zImporteComision = (zTotalPrecioData * zPorComision) / 100
-                            azdz.axgx(i, SqlHelper.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
+                            azdz.axgx(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
 
                         End If
 

@@ -333,7 +333,7 @@ Partial Public Class SalesReports3
                 dNumAperturas(17) = ParametroDec("DEPOSITO")
 
                 '<<Insertamos los resultados Totales por FP
-                azei.axhm(1D, SqlHelper.FechaMinima(), dNumAperturas(1), dNumAperturas(4), dNumAperturas(7), _
+                azei.axhm(1D, zSQL.FechaMinima(), dNumAperturas(1), dNumAperturas(4), dNumAperturas(7), _
                           dNumAperturas(10), dNumAperturas(11), dNumAperturas(12), dNumAperturas(13), dNumAperturas(14), dNumAperturas(15), dNumAperturas(16), _
                           iPersonas(1), iPersonas(2), iPersonas(3), iPersonas(4), iPersonas(5), iPersonas(6), dNumAperturas(17), _
                           iPersonas(7), iPersonas(8), dNumAperturas(19), dNumAperturas(18), "", "", "", "", "", "", "", "", "", dNumAperturas(20), 0D, 0D, 0D, 0D)
@@ -357,7 +357,7 @@ Partial Public Class SalesReports3
                             dImporte2(i) += dNumAperturas(17) 'Deposito
                         End If
                         dTotalCaja = dTotalCaja + dImporte2(i)
-                        azej.axfs(i, SqlHelper.FechaMinima(), dImporte2(i), 0D, 0D, 0, 0, 0, sConcepto2(i), "", "", 0D)
+                        azej.axfs(i, zSQL.FechaMinima(), dImporte2(i), 0D, 0D, 0, 0, 0, sConcepto2(i), "", "", 0D)
                     End If
                 Next
 
@@ -369,7 +369,7 @@ Partial Public Class SalesReports3
                     sConcepto2(1) = Traducs.Traducs.Traduc(6762)
                     dImporte2(1) = dNumAperturas(17) 'Deposito
                     dTotalCaja = dTotalCaja + dImporte2(1)
-                    azej.axfs(i, SqlHelper.FechaMinima(), dImporte2(1), 0D, 0D, 0, 0, 0, sConcepto2(1), "", "", 0D)
+                    azej.axfs(i, zSQL.FechaMinima(), dImporte2(1), 0D, 0D, 0, 0, 0, sConcepto2(1), "", "", 0D)
                 End If
 
                 'Calculamos el Desglose de la Cuadratura FP (Arqueo)
@@ -392,7 +392,7 @@ Partial Public Class SalesReports3
                         sFormaPago = PaymentFormNames.FindPaymentMethod(drFila.FormaPago)
                         sFormas(drFila.FormaPago) = sFormaPago
                         r += 1
-                        azek.axgc(r, SqlHelper.FechaMinima(), drFila.Importe, 0D, 0D, drFila.FormaPago, 0, 0, sFormaPago, "", "", 0D)
+                        azek.axgc(r, zSQL.FechaMinima(), drFila.Importe, 0D, 0D, drFila.FormaPago, 0, 0, sFormaPago, "", "", 0D)
                     End If
                 Next
 
@@ -416,7 +416,7 @@ Partial Public Class SalesReports3
                         ' computed gives 20. A form that is only counted shows its full counted
                         ' amount.
                         dSubtotal = dImportes(c) - dImporte2(c)
-                        azel.axgm(c, SqlHelper.FechaMinima(), dSubtotal, 0D, 0D, 0, 0, 0, sFormaC, "", "", 0D)
+                        azel.axgm(c, zSQL.FechaMinima(), dSubtotal, 0D, 0D, 0, 0, 0, sFormaC, "", "", 0D)
                     End If
 
                 Next

@@ -228,7 +228,7 @@ Partial Public Class SalesReports3
                 Dim found As Boolean
                 found = False
                 Dim paymentFilter As String
-                paymentFilter = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", SqlHelper.Cadena(docRow.Serie), docRow.Numero)
+                paymentFilter = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", zSQL.Cadena(docRow.Serie), docRow.Numero)
 
                 For Each paymentRow In payments.Select(paymentFilter)
                     docRow.Primera_FormaPago = paymentRow.Forma_Pago
@@ -253,7 +253,7 @@ Partial Public Class SalesReports3
 
                     For index = 0 To 99
                         If vatBases(index) <> Decimal.Zero Then
-                            azbv.axgc(index, SqlHelper.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, aayk, " ", " ", lastTerminal)
+                            azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, aayk, " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -283,7 +283,7 @@ Partial Public Class SalesReports3
 
                     For index = 1 To 99
                         If paymentCodes(index) > 0 Then
-                            azbu.axfs(index, SqlHelper.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
+                            azbu.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -395,7 +395,7 @@ Partial Public Class SalesReports3
             ' terminal 0 can be summarised.
             For index = 0 To 99
                 If vatBases(index) <> Decimal.Zero Then
-                    azbv.axgc(index, SqlHelper.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, aayk, " ", " ", lastTerminal)
+                    azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, aayk, " ", " ", lastTerminal)
                 End If
             Next
 
@@ -414,7 +414,7 @@ Partial Public Class SalesReports3
 
             For index = 1 To 99
                 If paymentCodes(index) > 0 Then
-                    azbu.axfs(index, SqlHelper.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
+                    azbu.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
                 End If
             Next
 

@@ -75,7 +75,7 @@ Partial Public Class SalesReports3
                         ' A slot whose bases net out to exactly zero is skipped, so no summary
                         ' line is written for it.
                         If importes(h) <> 0 Then
-                            tablaIva.AnadirFila(h, SqlHelper.FechaMinima, bases(h), importes(h), iva(h), 0, 0, 0, NombreImpuesto, " ", " ", UltimoTerminal)
+                            tablaIva.AnadirFila(h, zSQL.FechaMinima, bases(h), importes(h), iva(h), 0, 0, 0, NombreImpuesto, " ", " ", UltimoTerminal)
                         End If
                         h = h + 1
                     Loop While h <= 99
@@ -174,7 +174,7 @@ Partial Public Class SalesReports3
             ' no rows, every slot is zero and nothing is added.
             Dim j As Integer = 0
             Do
-                If importes(j) <> 0 Then tablaIva.AnadirFila(j, SqlHelper.FechaMinima, bases(j), importes(j), iva(j), 0, 0, 0, NombreImpuesto, " ", " ", UltimoTerminal)
+                If importes(j) <> 0 Then tablaIva.AnadirFila(j, zSQL.FechaMinima, bases(j), importes(j), iva(j), 0, 0, 0, NombreImpuesto, " ", " ", UltimoTerminal)
                 j = j + 1
             Loop While j <= 99
 
@@ -249,7 +249,7 @@ Partial Public Class SalesReports3
                 vtotveces = 0
                 ' Resetting to the minimum date makes the first row of each section print its date
                 ' header. After that, a header prints only when Fecha changes.
-                FechaUltimaVenta = SqlHelper.FechaMinima
+                FechaUltimaVenta = zSQL.FechaMinima
                 Zimpresora.EscribirTexto(TituloListado)
                 Zimpresora.EscribirTexto(Traduc(6511) & " : " & CStr(CDate(Parametro("FechaInicial"))))
                 Zimpresora.EscribirTexto(Traduc(5890) & "   : " & CStr(CDate(Parametro("FechaFinal"))))
@@ -319,7 +319,7 @@ Partial Public Class SalesReports3
                 vtotveces = 0
                 'Pendientes
 
-                FechaUltimaVenta = SqlHelper.FechaMinima
+                FechaUltimaVenta = zSQL.FechaMinima
                 Zimpresora.EscribirTexto(VarTrabajo.Ralla)
                 Zimpresora.EscribirTexto(Traduc(125).ToUpper)
                 '611111111111111111 12,240.00 12,240.00 25,680.00 1111

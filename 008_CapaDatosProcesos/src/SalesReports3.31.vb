@@ -288,7 +288,7 @@ Partial Public Class SalesReports3
             For Each dr In CashLinesTable.Rows
                 ' Sub-lines are fetched per cash line by its key of terminal, date and line
                 ' number.
-                mStrWhere = "Terminal = " + dr.Terminal.ToString + " AND Fecha = " + SqlHelper.Fecha(dr.Fecha) + " AND Linea = " + dr.Linea.ToString
+                mStrWhere = "Terminal = " + dr.Terminal.ToString + " AND Fecha = " + zSQL.Fecha(dr.Fecha) + " AND Linea = " + dr.Linea.ToString
                 Ta.FillMasivo(CashSubLinesTable, "*", "Caja_SubLineas", mStrWhere, "SubLinea", False, True, "")
 
                 For Each SBDr In CashSubLinesTable.Rows
@@ -327,7 +327,7 @@ Partial Public Class SalesReports3
                         ' Only methods with a positive value in SumImporteFP produce a summary
                         ' row.
                         If SumImporteFP(i1) > 0 Then
-                            PaymentSummaryTable.AddPaymentSummaryRow(CDec(i1), SqlHelper.FechaMinima(), SumImporteFP(i1), impEntrada(i1), 0, 0, 0, 0, dwDesFormaPago(i1), " ", " ", varSumImporteFPTerm)
+                            PaymentSummaryTable.AddPaymentSummaryRow(CDec(i1), zSQL.FechaMinima(), SumImporteFP(i1), impEntrada(i1), 0, 0, 0, 0, dwDesFormaPago(i1), " ", " ", varSumImporteFPTerm)
                         End If
                     Next
                     For j1 = 1 To 99 Step 1
@@ -353,7 +353,7 @@ Partial Public Class SalesReports3
             ' terminal's summary is written here.
             For ind = 1 To 99
                 If SumImporteFP(ind) > 0 Then
-                    PaymentSummaryTable.AddPaymentSummaryRow(CDec(ind), SqlHelper.FechaMinima(), SumImporteFP(ind), impEntrada(ind), 0, 0, 0, 0, dwDesFormaPago(ind), " ", " ", varSumImporteFPTerm)
+                    PaymentSummaryTable.AddPaymentSummaryRow(CDec(ind), zSQL.FechaMinima(), SumImporteFP(ind), impEntrada(ind), 0, 0, 0, 0, dwDesFormaPago(ind), " ", " ", varSumImporteFPTerm)
                 End If
             Next
 

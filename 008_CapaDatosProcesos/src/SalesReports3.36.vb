@@ -123,7 +123,7 @@ Partial Public Class SalesReports3
                 For Each dr In Me.azgi.Select("Todas_TyC = '" & Todas_TyC(P) & "'")
                     Unidades += dr.Unidades
                 Next dr
-                Me.azgj.AddVistaVentasTpvTycRow(Art(P), Unidades, ArticuloDescripcion(P), 0, SqlHelper.FechaMinima, TyCD1(P), TyCD2(P), TyCD3(P), 0, 0, 0, 0, 0, "")
+                Me.azgj.AddVistaVentasTpvTycRow(Art(P), Unidades, ArticuloDescripcion(P), 0, zSQL.FechaMinima, TyCD1(P), TyCD2(P), TyCD3(P), 0, 0, 0, 0, 0, "")
                 ' Reset so each combination's total does not carry into the next.
                 Unidades = 0
             Next

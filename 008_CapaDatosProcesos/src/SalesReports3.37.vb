@@ -327,7 +327,7 @@ Partial Public Class SalesReports3
 
                 Next
 
-                vistaDeparPlus.AddDeparPlusRow(_loop, SqlHelper.FechaMinima, CDec(sQ), CDec(sT), sfPLU(_loop), 0, 0, 0, sfDes(_loop), "", "", 0D)
+                vistaDeparPlus.AddDeparPlusRow(_loop, zSQL.FechaMinima, CDec(sQ), CDec(sT), sfPLU(_loop), 0, 0, 0, sfDes(_loop), "", "", 0D)
                 ' Assigning Nothing sets a Decimal to 0, which resets the sums for the next PLU.
                 sQ = Nothing
                 sT = Nothing
@@ -438,7 +438,7 @@ Partial Public Class SalesReports3
                 ' Combined entries are keyed from 101 upward, and plain entries from 0. With 3
                 ' plain PLUs the keys are 0, 1, 2, and combined ones start at 101. The two ranges
                 ' stay apart only while there are at most 101 plain PLUs.
-                vistaDeparPlus.AddDeparPlusRow(sC, SqlHelper.FechaMinima, sQ, sT, sfPLU(_loop), 0, 0, 0, sfDes(_loop), "", "", 0D)
+                vistaDeparPlus.AddDeparPlusRow(sC, zSQL.FechaMinima, sQ, sT, sfPLU(_loop), 0, 0, 0, sfDes(_loop), "", "", 0D)
                 sQ = Nothing
                 sT = Nothing
 

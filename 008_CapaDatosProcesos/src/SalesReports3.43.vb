@@ -152,7 +152,7 @@ Partial Public Class SalesReports3
                     UnidadesPLU = UnidadesPLU + Row.Unidades
                 Next Row
                 ' The first argument is the PLU's position, 0-based, in the order found above.
-                ClsListado.InsertarListado(CDec(Plu1), SqlHelper.FechaMinima(), UnidadesPLU, 0, Plus(Plu1), 0, 0, 0, Nombre(Plu1), "", "", 0)
+                ClsListado.InsertarListado(CDec(Plu1), zSQL.FechaMinima(), UnidadesPLU, 0, Plus(Plu1), 0, 0, 0, Nombre(Plu1), "", "", 0)
                 ' The accumulator must be cleared after each insert, or the next PLU would carry
                 ' these units.
                 UnidadesPLU = 0
@@ -261,7 +261,7 @@ Partial Public Class SalesReports3
             Else
                 NumPacks = 0
             End If
-            ClsTotalListado.InsertarTotal(1, SqlHelper.FechaMinima(), NumPacks, 0, 0, 0, 0, 0, "TOTAL PACKS", "", "", 0)
+            ClsTotalListado.InsertarTotal(1, zSQL.FechaMinima(), NumPacks, 0, 0, 0, 0, 0, "TOTAL PACKS", "", "", 0)
 
             'mostramos filtro
             Dim DescParam As String = ""
@@ -460,7 +460,7 @@ Partial Public Class SalesReports3
                         ' Every driver × terminal × day combination is filtered separately. The
                         ' work grows with the product of the three counts, even when most
                         ' combinations have no rows.
-                        For Each Row In Dt.Select("Repartidor = " & RepartidoresRow.Codigo & " AND Terminal = " & Terminales(t) & " AND Fecha = " & SqlHelper.FechaMem(Dias(i)), "")
+                        For Each Row In Dt.Select("Repartidor = " & RepartidoresRow.Codigo & " AND Terminal = " & Terminales(t) & " AND Fecha = " & zSQL.FechaMem(Dias(i)), "")
                             ' Only the sum matching the driver's commission type is added. A type
                             ' outside 1–5 adds no commission, but its sales still go into
                             ' Total_ConRecDtoFiltrado.

@@ -152,7 +152,7 @@ Public Class SalesReports3
                         ' DescTerminal still belong to the previous type. One row is written per
                         ' type even when the group spans several terminals, and it carries the
                         ' description from the group's last row.
-                        azhr.axgx(xRegistro, SqlHelper.FechaMinima, xBase, xNumTic,
+                        azhr.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
                         0, 0, 0, 0, 0, 0, 0, 0, xTipoDoc, 0, 0, 0, 0, "", "", DescTerminal, "", "",
                         "", "", "", "", "")
                         xBase = 0
@@ -162,7 +162,7 @@ Public Class SalesReports3
                         For zNum = 0 To 99
                             If zBase(zNum) <> 0 Then
                                 xRegistroIva = xRegistroIva + 1
-                                azho.axgc(xRegistroIva, SqlHelper.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, aayk, "", "", 0)
+                                azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, aayk, "", "", 0)
                             End If
                         Next zNum
                         ' Clearing every slot keeps rates and amounts from carrying into the next
@@ -282,7 +282,7 @@ Public Class SalesReports3
             ' ----- Impresion del Resumen Diario -----
             If xTipoDoc > 0 Then
                 xRegistro = xRegistro + 1
-                azhr.axgx(xRegistro, SqlHelper.FechaMinima, xBase, xNumTic,
+                azhr.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
                 0, 0, 0, 0, 0, 0, 0, 0, xTipoDoc, 0, 0, 0, 0, "", "", DescTerminal, "", "",
                 "", "", "", "", "")
                 xBase = 0
@@ -290,7 +290,7 @@ Public Class SalesReports3
                 For zNum = 0 To 99
                     If zBase(zNum) <> 0 Then
                         xRegistroIva = xRegistroIva + 1
-                        azho.axgc(xRegistroIva, SqlHelper.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, aayk, "", "", 0)
+                        azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, aayk, "", "", 0)
                     End If
                 Next zNum
                 For xRegIva = 0 To 99
@@ -390,7 +390,7 @@ Public Class SalesReports3
                 For xRecorreFp = 1 To 99
                     If zImporte(xRecorreFp) > 0 Then
                         xRegistroFp = xRegistroFp + 1
-                        azhp.axfs(xRegistroFp, SqlHelper.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                        azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                            zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                     End If
                 Next xRecorreFp
@@ -435,7 +435,7 @@ Public Class SalesReports3
             For xRecorreFp = 1 To 99
                 If zImporte(xRecorreFp) > 0 Then
                     xRegistroFp = xRegistroFp + 1
-                    azhp.axfs(xRegistroFp, SqlHelper.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                    azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                       zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                 End If
             Next xRecorreFp
@@ -459,7 +459,7 @@ Public Class SalesReports3
                 For xRecorreFp = 1 To 99
                     If zImporte(xRecorreFp) > 0 Then
                         xRegistroFp = xRegistroFp + 1
-                        azhp.axfs(xRegistroFp, SqlHelper.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                        azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                            zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                     End If
                 Next xRecorreFp
@@ -489,7 +489,7 @@ Public Class SalesReports3
             For xRecorreFp = 1 To 99
                 If zImporte(xRecorreFp) > 0 Then
                     xRegistroFp = xRegistroFp + 1
-                    azhp.axfs(xRegistroFp, SqlHelper.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                    azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                       zImporte(xRecorreFp), 0, 0, 9, zDescr(xRecorreFp), " ", " ", 0)
                 End If
             Next xRecorreFp

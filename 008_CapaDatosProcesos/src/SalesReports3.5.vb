@@ -1,7 +1,7 @@
 Imports CapaDatos
 Imports CapaUtil.zClsListado
 Imports System.Data.SqlClient
-Imports SqlHelper
+Imports CapaUtil.zSQL
 Imports CapaUtil.zFormatStr
 Imports CapaDatosProcesos.DsInformes
 

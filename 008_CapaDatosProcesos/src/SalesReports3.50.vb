@@ -281,7 +281,7 @@ Partial Public Class SalesReports3
             ' last one wins, and documents with no such row get 0.
             For Each VDocCabe In _TablaCabeceras.Select
                 EsntaEnDoc = False
-                Dim VExp1 As String = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", SqlHelper.Cadena(VDocCabe.Serie), VDocCabe.Numero)
+                Dim VExp1 As String = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", zSQL.Cadena(VDocCabe.Serie), VDocCabe.Numero)
                 For Each Filat In TablaFormasPago.Select(VExp1)
                     VDocCabe.Primera_FormaPago = Filat.Forma_Pago
                     EsntaEnDoc = True
@@ -304,7 +304,7 @@ Partial Public Class SalesReports3
 
                     For BoCont As Integer = 0 To 99
                         If VBase(BoCont) <> 0 Then
-                            _NewTablaGlobalIva.InsertarFila(CInt(BoCont), SqlHelper.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, m_VIdioma, " ", " ", VTerminal)
+                            _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, m_VIdioma, " ", " ", VTerminal)
                         End If
                     Next
 
@@ -334,7 +334,7 @@ Partial Public Class SalesReports3
                     ' never output, which is why the reset loop below also starts at 1.
                     For ContFPG2 As Integer = 1 To 99
                         If VCodigoFpago(ContFPG2) > 0 Then
-                            _NewTablaGlobalFp.InsertarFila(CInt(ContFPG2), SqlHelper.FechaMinima, VCodigoFpago(ContFPG2), VImporteTipoFpago(ContFPG2), 0, VContTipoFpago(ContFPG2), 0, 0, VDescripcionTratadaGlobal(ContFPG2), " ", " ", VTerminal)
+                            _NewTablaGlobalFp.InsertarFila(CInt(ContFPG2), zSQL.FechaMinima, VCodigoFpago(ContFPG2), VImporteTipoFpago(ContFPG2), 0, VContTipoFpago(ContFPG2), 0, 0, VDescripcionTratadaGlobal(ContFPG2), " ", " ", VTerminal)
                         End If
                     Next
                     For ContFPG2 As Integer = 1 To 99
@@ -441,7 +441,7 @@ Partial Public Class SalesReports3
             ' runs for Terminal = 0.
             For BoCont As Integer = 0 To 99
                 If VBase(BoCont) <> 0 Then
-                    _NewTablaGlobalIva.InsertarFila(CInt(BoCont), SqlHelper.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, m_VIdioma, " ", " ", VTerminal)
+                    _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, m_VIdioma, " ", " ", VTerminal)
                 End If
             Next
 
@@ -458,7 +458,7 @@ Partial Public Class SalesReports3
 
             For ContFPG2 As Integer = 1 To 99
                 If VCodigoFpago(ContFPG2) > 0 Then
-                    _NewTablaGlobalFp.InsertarFila(CInt(ContFPG2), SqlHelper.FechaMinima, VCodigoFpago(ContFPG2), VImporteTipoFpago(ContFPG2), 0, VContTipoFpago(ContFPG2), 0, 0, VDescripcionTratadaGlobal(ContFPG2), " ", " ", VTerminal)
+                    _NewTablaGlobalFp.InsertarFila(CInt(ContFPG2), zSQL.FechaMinima, VCodigoFpago(ContFPG2), VImporteTipoFpago(ContFPG2), 0, VContTipoFpago(ContFPG2), 0, 0, VDescripcionTratadaGlobal(ContFPG2), " ", " ", VTerminal)
                 End If
             Next
 

@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
 
                 ' Takes one day's documents sorted by Serie, so each series is contiguous, as the
                 ' series-change flush below requires.
-                Dim vAux() As DataRow = Me.DocumentHeaders.Select("Fecha = " & SqlHelper.FechaMem(vFechas(L)), "Serie")
+                Dim vAux() As DataRow = Me.DocumentHeaders.Select("Fecha = " & CapaUtil.zSQL.FechaMem(vFechas(L)), "Serie")
 
                 For QueRacha = 0 To vAux.Length - 1
                     aDoc = vAux(QueRacha)
@@ -340,7 +340,7 @@ Partial Public Class SalesReports3
                 If zVisible(aux) Then
                     ' The slot index serves as the row key. FechaMinima is used because this
                     ' summary does not belong to any single day.
-                    IvaTable.AddIvaRow(CDec(aux), SqlHelper.FechaMinima(), cIva(aux), cBase(aux), cCuota(aux), 0, 0, 0, " ", " ", " ", dTerminalFicticio)
+                    IvaTable.AddIvaRow(CDec(aux), CapaUtil.zSQL.FechaMinima(), cIva(aux), cBase(aux), cCuota(aux), 0, 0, 0, " ", " ", " ", dTerminalFicticio)
                 End If
             Next
 

@@ -155,7 +155,7 @@ Partial Public Class SalesReports3
                 PPwr = 0
                 vFP = ""
                 vSerie = ""
-                For Each dr In azjh.Select("Fecha = " + CapaUtil.SqlHelper.FechaMem(vF3(n2)) + " AND Terminal = " & vT(n1), "Serie")
+                For Each dr In azjh.Select("Fecha = " + CapaUtil.zSQL.FechaMem(vF3(n2)) + " AND Terminal = " & vT(n1), "Serie")
                     ' TotalDoc sums the documents reached by this loop and is later compared with
                     ' the payments collected.
                     TotalDoc += dr.Total_Documento
@@ -167,7 +167,7 @@ Partial Public Class SalesReports3
                         Else
 
                             Dim arrOriginal6() As DsInformesPuente.DtFormasPagoNuevoRow
-                            arrOriginal6 = dt.Select("Serie = " + CapaUtil.SqlHelper.Cadena(vSerie) + " AND Fecha = " + CapaUtil.SqlHelper.FechaMem(vF3(n2)) + " AND Terminal = " & vT(n1))
+                            arrOriginal6 = dt.Select("Serie = " + CapaUtil.zSQL.Cadena(vSerie) + " AND Fecha = " + CapaUtil.zSQL.FechaMem(vF3(n2)) + " AND Terminal = " & vT(n1))
 
                             For Each drFP In arrOriginal6
                                 ' Forma_Pago is used directly as an index, so codes must fall
@@ -384,7 +384,7 @@ Partial Public Class SalesReports3
                 ' inside the loop never reaches. With no documents, vqiva stays all False and no
                 ' row is written.
                 Dim arrOriginal3() As DsInformesPuente.DtFormasPagoNuevoRow
-                arrOriginal3 = dt.Select("Serie = " + CapaUtil.SqlHelper.Cadena(vSerie) + " AND Fecha = " + CapaUtil.SqlHelper.FechaMem(vF3(n2)) + " AND Terminal = " & vT(n1))
+                arrOriginal3 = dt.Select("Serie = " + CapaUtil.zSQL.Cadena(vSerie) + " AND Fecha = " + CapaUtil.zSQL.FechaMem(vF3(n2)) + " AND Terminal = " & vT(n1))
 
                 For Each drFP In arrOriginal3
                     vFormasPago(drFP.Forma_Pago) = drFP.Forma_Pago
@@ -585,7 +585,7 @@ Partial Public Class SalesReports3
 
         For scev As Integer = 0 To 99
             If vqiva(scev) = True Then
-                VatSummaryTable.axgc(scev, CapaUtil.SqlHelper.FechaMinima, vbasei(scev), vivai(scev), vtotal(scev), 0, 0, 0, " ", " ", " ", TerminalQ1)
+                VatSummaryTable.axgc(scev, CapaUtil.zSQL.FechaMinima, vbasei(scev), vivai(scev), vtotal(scev), 0, 0, 0, " ", " ", " ", TerminalQ1)
             End If
         Next
 
@@ -620,7 +620,7 @@ Partial Public Class SalesReports3
             If vFormasPago(KK) > 0 Then
                 Contador += 1
                 vDescFormaPago(KK) = PaymentFormNames.FindPaymentMethod(vFormasPago(KK))
-                PaymentSummaryTable.axfs(Contador, CapaUtil.SqlHelper.FechaMinima, vNumeroFPago(KK), vImporteFormaPago(KK), vFormasPago(KK), 0, 0, 0, vDescFormaPago(KK), " ", " ", 0)
+                PaymentSummaryTable.axfs(Contador, CapaUtil.zSQL.FechaMinima, vNumeroFPago(KK), vImporteFormaPago(KK), vFormasPago(KK), 0, 0, 0, vDescFormaPago(KK), " ", " ", 0)
 
             End If
         Next
@@ -628,7 +628,7 @@ Partial Public Class SalesReports3
         If vImporteFormaPago(0) <> 0 Then
             Contador += 1
             vDescFormaPago(0) = "Pendiente de Cobro"
-            PaymentSummaryTable.axfs(Contador, CapaUtil.SqlHelper.FechaMinima, vNumeroFPago(0), vImporteFormaPago(0), 999, 0, 0, 0, vDescFormaPago(0), " ", " ", 0)
+            PaymentSummaryTable.axfs(Contador, CapaUtil.zSQL.FechaMinima, vNumeroFPago(0), vImporteFormaPago(0), 999, 0, 0, 0, vDescFormaPago(0), " ", " ", 0)
         End If
 
         Dim vFP1 As String = ""

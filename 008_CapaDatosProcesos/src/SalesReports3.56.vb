@@ -111,7 +111,7 @@ Partial Public Class SalesReports3
                 Existe = False
                 ' Linea = 1 selects the first payment row of the document. If several rows match,
                 ' the last one iterated wins. With none, Primera_FormaPago is set to 0.
-                ClauseWherePago = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", SqlHelper.Cadena(Documentos.Serie), Documentos.Numero)
+                ClauseWherePago = String.Format("(Serie = {0}) AND (Numero = {1} AND (Linea=1))", zSQL.Cadena(Documentos.Serie), Documentos.Numero)
                 Expr = String.Format("{0}", ClauseWherePago)
                 For Each PagoRow In Pagos.Select(Expr)
                     Documentos.Primera_FormaPago = PagoRow.Forma_Pago
@@ -142,7 +142,7 @@ Partial Public Class SalesReports3
                 If terminal <> 0 And Documentos.Terminal <> terminal Then
                     For term1 = 0 To 99
                         If iva_base(term1) <> 0 Then
-                            azjp.axgc((term1), SqlHelper.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, aayk, " ", " ", terminal)
+                            azjp.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, aayk, " ", " ", terminal)
                         End If
                     Next
 
@@ -179,7 +179,7 @@ Partial Public Class SalesReports3
                     ' accumulated but never written.
                     For term1 = 1 To 99
                         If Forma(term1) > 0 Then
-                            azjq.axfs((term1), SqlHelper.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
+                            azjq.axfs((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
                         End If
                     Next
                     ' Resets the payment accumulators for the next terminal. Index 0 is not
@@ -283,7 +283,7 @@ Partial Public Class SalesReports3
             ' would be summarized.
             For term1 = 0 To 99
                 If iva_base(term1) <> 0 Then
-                    azjp.axgc((term1), SqlHelper.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, aayk, " ", " ", terminal)
+                    azjp.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, aayk, " ", " ", terminal)
                 End If
             Next
 
@@ -301,7 +301,7 @@ Partial Public Class SalesReports3
             Next
             For term1 = 1 To 99
                 If Forma(term1) > 0 Then
-                    azjq.axfs((term1), SqlHelper.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
+                    azjq.axfs((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
                 End If
             Next
 

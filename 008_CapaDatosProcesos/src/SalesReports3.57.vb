@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
                         If bases(i) <> 0 Then
                             ' Each slot with a base becomes one summary row tagged with Term.
                             ' WriteReportBody selects these rows by terminal.
-                            DtIva.axgc(i, SqlHelper.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, TextoIva, " ", " ", Term)
+                            DtIva.axgc(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, TextoIva, " ", " ", Term)
                         End If
                     Next
 
@@ -175,7 +175,7 @@ Partial Public Class SalesReports3
             ' slots are written here.
             For i = 0 To 99
                 If bases(i) <> 0 Then
-                    DtIva.axgc(i, SqlHelper.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, TextoIva, " ", " ", Term)
+                    DtIva.axgc(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, TextoIva, " ", " ", Term)
 
                 End If
             Next

@@ -24,7 +24,7 @@ Partial Public Class SalesReports3
 
             ' FechaMinima means no date has been printed yet, so the first date group gets no
             ' blank line before it.
-            FechaRot = SqlHelper.FechaMinima
+            FechaRot = zSQL.FechaMinima
 
             ' Leemos los valores de la tabla de trabajo
             Dim CABs As CapaDatosProcesos.DsInformes.GeneralRow
@@ -112,7 +112,7 @@ Partial Public Class SalesReports3
                         ' A new date resets both lower breaks, so their headers repeat under each
                         ' date even when their values have not changed.
                         If CABs.Fecha <> FechaRot Then
-                            If FechaRot <> SqlHelper.FechaMinima Then
+                            If FechaRot <> zSQL.FechaMinima Then
                                 oS.EscribirTexto(" ")
                             End If
                             Imprimir = True
@@ -184,7 +184,7 @@ Partial Public Class SalesReports3
 
                 ' Reset the break state so the next terminal starts its first date without a blank
                 ' line and prints every group header again.
-                FechaRot = SqlHelper.FechaMinima
+                FechaRot = zSQL.FechaMinima
                 FamiliaRot = 0
                 TerminalRot = 0
             Next

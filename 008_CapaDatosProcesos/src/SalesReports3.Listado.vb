@@ -104,7 +104,7 @@ Partial Public Class SalesReports3
                 If sSerieAnt <> "" Then
                     If oResumenDiarioRow.Serie <> sSerieAnt Then
                         nLineaListado += 1
-                        DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.SqlHelper.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
+                        DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
                                   sTerminal, sSerieAnt, "", "", "", "", "", "")
                         nB1 = 0
                         nBN = 0
@@ -123,7 +123,7 @@ Partial Public Class SalesReports3
                     ' would duplicate it.
                     If Not bEstaVacio Then
                         nLineaListado += 1
-                        DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.SqlHelper.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
+                        DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
                                   sTerminal, sSerieAnt, "", "", "", "", "", "")
                         nB1 = 0
                         nBN = 0
@@ -135,7 +135,7 @@ Partial Public Class SalesReports3
                     For nIVA = 0 To 99
                         If aBaseIVA(nIVA) <> 0 Then
                             nLineaIva += 1
-                            DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.SqlHelper.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, nTipoIva, sSerieAnt, "", nTerminalAnt)
+                            DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, nTipoIva, sSerieAnt, "", nTerminalAnt)
                         End If
                     Next
                     For nIVA = 0 To 99
@@ -243,7 +243,7 @@ Partial Public Class SalesReports3
             ' An empty result leaves both values at 0, so nothing is written for the last group.
             If nTerminalAnt > 0 AndAlso nTipoAnt > 0 Then
                 nLineaListado += 1
-                DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.SqlHelper.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
+                DtListado.AgregarLineaResumen(nLineaListado, CapaUtil.zSQL.FechaMinima, nB1, nBN, nTerminalAnt, 0, 0, 0, 0, 0, 0, 0, nTipoAnt, 0, 0, 0, 0, sNumInicial, sNumFinal,
                           sTerminal, sSerieAnt, "", "", "", "", "", "")
                 nB1 = 0
                 nBN = 0
@@ -252,7 +252,7 @@ Partial Public Class SalesReports3
                 For nIVA = 0 To 99
                     If aBaseIVA(nIVA) <> 0 Then
                         nLineaIva += 1
-                        DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.SqlHelper.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, nTipoIva, sSerieAnt, "", nTerminalAnt)
+                        DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, nTipoIva, sSerieAnt, "", nTerminalAnt)
                     End If
                 Next
                 For nIVA = 0 To 99
@@ -360,7 +360,7 @@ Partial Public Class SalesReports3
                     For nFPX = 1 To 99
                         If aImporteFP(nFPX) > 0 Then
                             nLineaListadoFP = nLineaListadoFP + 1
-                            DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.SqlHelper.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
+                            DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
                         End If
                     Next
                     For nFPX = 1 To 99
@@ -410,7 +410,7 @@ Partial Public Class SalesReports3
             For nFPX = 1 To 99
                 If aImporteFP(nFPX) > 0 Then
                     nLineaListadoFP = nLineaListadoFP + 1
-                    DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.SqlHelper.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
+                    DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
                 End If
             Next
             For nFPX = 1 To 99
@@ -440,7 +440,7 @@ Partial Public Class SalesReports3
                     For nFPX = 1 To 99
                         If aImporteFP(nFPX) > 0 Then
                             nLineaListadoFP = nLineaListadoFP + 1
-                            DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.SqlHelper.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
+                            DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 0, aDescFP(nFPX), " ", " ", sTerminalAnt2)
                         End If
                     Next
                     For nFPX = 1 To 99
@@ -472,7 +472,7 @@ Partial Public Class SalesReports3
             For nFPX = 1 To 99
                 If aImporteFP(nFPX) > 0 Then
                     nLineaListadoFP = nLineaListadoFP + 1
-                    DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.SqlHelper.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 9, aDescFP(nFPX), " ", " ", sTerminalAnt2)
+                    DtResumenFP.AgregarLineaFP(nLineaListadoFP, CapaUtil.zSQL.FechaMinima, aNumDedvuelFact(nFPX), aBaseFP(nFPX), aImporteFP(nFPX), 0, 0, 9, aDescFP(nFPX), " ", " ", sTerminalAnt2)
                 End If
             Next
 

@@ -395,7 +395,7 @@ Partial Public Class SalesReports3
                 Next
 
                 num += 1
-                DeparPlus.AddDeparPlusRow(num, SqlHelper.FechaMinima(), unidades, importe, 0, Departamentos(iii), 0, 0, NomDepartamentos(iii), "", "", 0)
+                DeparPlus.AddDeparPlusRow(num, zSQL.FechaMinima(), unidades, importe, 0, Departamentos(iii), 0, 0, NomDepartamentos(iii), "", "", 0)
 
                 Suma += importe
                 unidades = 0

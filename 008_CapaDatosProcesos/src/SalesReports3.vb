@@ -120,7 +120,7 @@ Partial Public Class SalesReports3
 						If DatosAcumulador(i) > 0 Then
 							' The last argument is the employee code, not a terminal. PrintListing
 							' selects these rows by comparing FilaD.Terminal with the employee.
-							DsImpuestosAcumuladosFp.AddFpRow(CDec(i), SqlHelper.FechaMinima, DatosAcumulador(i), PagosAcumulador(i), 0, ContadorAcumulador(i), 0, 0, DescrAcumulador(i), " ", " ", ContrTerm)
+							DsImpuestosAcumuladosFp.AddFpRow(CDec(i), zSQL.FechaMinima, DatosAcumulador(i), PagosAcumulador(i), 0, ContadorAcumulador(i), 0, 0, DescrAcumulador(i), " ", " ", ContrTerm)
 						End If
 					Next
 
@@ -129,7 +129,7 @@ Partial Public Class SalesReports3
 					' of 160.00 give a row of -10.00.
 					If Not Total_Pagos = Total Then
 						Dim Devol As Decimal = Total - Total_Pagos
-						DsImpuestosAcumuladosFp.AddFpRow(CDec(100), SqlHelper.FechaMinima, 0, Devol, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", ContrTerm)
+						DsImpuestosAcumuladosFp.AddFpRow(CDec(100), zSQL.FechaMinima, 0, Devol, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", ContrTerm)
 					End If
 
 					Total = 0
@@ -171,7 +171,7 @@ Partial Public Class SalesReports3
 
 			For i As Integer = 1 To 99
 				If DatosAcumulador(i) > 0 Then
-					DsImpuestosAcumuladosFp.AddFpRow(CDec(i), SqlHelper.FechaMinima, DatosAcumulador(i), PagosAcumulador(i), 0, ContadorAcumulador(i), 0, 0, DescrAcumulador(i), " ", " ", ContrTerm)
+					DsImpuestosAcumuladosFp.AddFpRow(CDec(i), zSQL.FechaMinima, DatosAcumulador(i), PagosAcumulador(i), 0, ContadorAcumulador(i), 0, 0, DescrAcumulador(i), " ", " ", ContrTerm)
 				End If
 			Next
 

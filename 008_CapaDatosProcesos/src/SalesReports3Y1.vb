@@ -313,7 +313,7 @@ Partial Public Class SalesReports3
                     CadenaTermianl = TerminalMaintenanceValidator.akeb(iTerminales_Double(liTer))
 
                     'ahora pongo la linea del total
-                    azcz.axgm(liTer, SqlHelper.FechaMinima, _
+                    azcz.axgm(liTer, zSQL.FechaMinima, _
                     iTerminales_Double(liTer), i_Terminal, 0, _
                     0, 0, 0, CadenaTermianl, "", "", 0)
 
@@ -419,7 +419,7 @@ Partial Public Class SalesReports3
                         ' A slot is written when its code was stored, even if the net amount is
                         ' zero or negative.
                         If aArMatImp1(i) > 0 Then
-                            azcy.axfs(i, SqlHelper.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
+                            azcy.axfs(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
                                        0, 0, 0, aArMatImp1D(i), " ", " ", iTerminal_Ant)
                         End If
                     Next
@@ -452,7 +452,7 @@ Partial Public Class SalesReports3
             ' loop never reaches.
             For i As Int32 = 1 To 99
                 If aArMatImp1(i) > 0 Then
-                    azcy.axfs(i, SqlHelper.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
+                    azcy.axfs(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
                                0, 0, 0, aArMatImp1D(i), " ", " ", iTerminal_Ant)
                 End If
             Next
@@ -472,7 +472,7 @@ Partial Public Class SalesReports3
                 For i As Int32 = 1 To 99
                     If aAr_mat_Imp1(i) > 0 Then
 
-                        s_Iva.axgc(i, SqlHelper.FechaMinima, aAr_mat_Imp1(i), aAr_mat_Imp2(i), 0, _
+                        s_Iva.axgc(i, zSQL.FechaMinima, aAr_mat_Imp1(i), aAr_mat_Imp2(i), 0, _
                                     0, 0, 0, aArMatImp2D(i), " ", " ", 0)
 
                     End If

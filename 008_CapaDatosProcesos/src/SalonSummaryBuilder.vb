@@ -180,9 +180,9 @@ Public Class SalonSummaryBuilder
 
         If sCondicion.Length > 0 Then
             ' The report date is given as both ends of the range.
-            sCondicion &= " AND " & SqlHelper.FechaEntre("Fecha", dFechaInforme, dFechaInforme)
+            sCondicion &= " AND " & zSQL.FechaEntre("Fecha", dFechaInforme, dFechaInforme)
         Else
-            sCondicion = SqlHelper.FechaEntre("Fecha", dFechaInforme, dFechaInforme)
+            sCondicion = zSQL.FechaEntre("Fecha", dFechaInforme, dFechaInforme)
         End If
         ' Pendiente is compared as the text 'False'.
         sCondicion &= " AND Pendiente = 'False'"
@@ -227,9 +227,9 @@ Public Class SalonSummaryBuilder
             sCondicion = sCondicion & " AND Salon = 0"
         End If
         If sCondicion.Length > 0 Then
-            sCondicion &= " AND " & SqlHelper.FechaEntre("Fecha", dFechaInforme, dFechaInforme)
+            sCondicion &= " AND " & zSQL.FechaEntre("Fecha", dFechaInforme, dFechaInforme)
         Else
-            sCondicion = SqlHelper.FechaEntre("Fecha", dFechaInforme, dFechaInforme)
+            sCondicion = zSQL.FechaEntre("Fecha", dFechaInforme, dFechaInforme)
         End If
         sCondicion = sCondicion & " AND Pendiente = 'False' and Origen_Comanda = 0"
 

@@ -3,7 +3,7 @@ Imports System.Web
 Imports System.Windows.Forms
 Imports CapaUtil
 Imports CapaUtil.zExcepcion
-Imports CapaUtil.SqlHelper
+Imports CapaUtil.zSQL
 Imports Traducs.Traducs
 
 #End Region
@@ -612,12 +612,12 @@ Partial Public Class SettingsSeeder
                 .Texto_Display_Cortesia_Linea2 = ""
                 .Texto_Display_Linea_Final1 = ""
                 .Texto_Display_Linea_Final2 = ""
-                .Tiempo_Display_Mensaje_Cortesia = SqlHelper.FechaMinima
+                .Tiempo_Display_Mensaje_Cortesia = zSQL.FechaMinima
                 .Activar_Fondo_Espera = False
                 .Fondo_Espera_Salon_Imagen = 0
-                .Fondo_Espera_Tiempo_Activacion = SqlHelper.FechaMinima
+                .Fondo_Espera_Tiempo_Activacion = zSQL.FechaMinima
                 .Fondo_Espera_Ruta_Imagen = ""
-                .Tiempo_Bloqueo_Automatico = SqlHelper.FechaMinima
+                .Tiempo_Bloqueo_Automatico = zSQL.FechaMinima
                 .Password_Bloqueo = "0"
                 .Activar_Segunda_Pantalla = False
                 .Codigo_Segunda_Pantalla = 0
@@ -727,7 +727,7 @@ Partial Public Class SettingsSeeder
                 .Impresora_DocumentosGestion = 0
                 .BorrarDisplayDespuesDeTicket = False
                 .Opcion_AnularApuntesCaja = 1
-                .Vending_HoraCierreAutomatico = SqlHelper.FechaMinima
+                .Vending_HoraCierreAutomatico = zSQL.FechaMinima
                 .Vending_TipoCierre = 0
                 .Diseno_Encargos = ""
                 .Esperar_Avisos_Jalsavelnda = False

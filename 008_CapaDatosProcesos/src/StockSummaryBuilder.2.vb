@@ -11,7 +11,7 @@ Partial Public Class StockSummaryBuilder
     Public Shared Sub FillInventoryTable(ByRef Tabla As CapaDatos_Stocks.DsStock.DTInventarioDataTable, ByVal CodigoAlmacen1 As Decimal, ByVal CodigoAlmacen2 As Decimal, ByVal CodigoFamilia1 As Decimal, ByVal CodigoFamilia2 As Decimal, ByVal CodigoSubfamilia1 As Decimal, ByVal CodigoSubfamilia2 As Decimal, ByVal CodigoArticulo1 As Decimal, ByVal CodigoArticulo2 As Decimal, ByVal FechaInventario As Date, ByVal TipoValoracion As Integer, ByVal NoIncluirArticulosSinStock As Boolean, Optional ByVal SoloArticulosSinNumeroSerie As Boolean = False, Optional ByVal SoloArticulosSinTyC As Boolean = False, Optional ByVal ByTipoIVA As Integer = 1, Optional ByVal SoloArticulosSinTrazabilidad As Boolean = False, Optional ByVal HUCPxTipoIVA As Boolean = False) 'Tipo Valoracion 1=PMC,2=UPC,3=Precio Medio Compra,4=Precio Medio Compra si existe si no UPC
         ' Used as the lower bound of every date range, so all movements up to FechaInventario are
         ' included.
-        Dim FechaMinima As Date = SqlHelper.FechaMinima()
+        Dim FechaMinima As Date = zSQL.FechaMinima()
         Dim TA As New zTableAdapter
         Dim sSQL_select1 As String = ""
         Dim sSQL_from1 As String = ""
@@ -38,19 +38,19 @@ Partial Public Class StockSummaryBuilder
         sSQL_select1 &= "(SELECT SUM(Uds) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) AS UI," & vbCrLf
         ' Free units are added to bought units, and both are scaled by Coeficiente, so they match
         ' the stock unit.
-        sSQL_select1 &= "(SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UC," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UC," & vbCrLf
         ' Adjustments are split by sign into an incoming and an outgoing column. Manufacturing
         ' lines below are split the same way.
-        sSQL_select1 &= "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS URI," & vbCrLf
-        sSQL_select1 &= "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS URO," & vbCrLf
-        sSQL_select1 &= "(SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UFI," & vbCrLf
-        sSQL_select1 &= "(SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UFO," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS URI," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS URO," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds >= 0 AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UFI," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds < 0 AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UFO," & vbCrLf
         ' A transfer counts as incoming in its entry warehouse and as outgoing in its exit
         ' warehouse, so it moves stock without changing the total.
-        sSQL_select1 &= "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UTI," & vbCrLf
-        sSQL_select1 &= "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UTO," & vbCrLf
-        sSQL_select1 &= "(SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UV," & vbCrLf
-        sSQL_select1 &= "(SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UG," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UTI," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UTO," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UV," & vbCrLf
+        sSQL_select1 &= "(SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS UG," & vbCrLf
         sSQL_select1 &= "Articulos.Tipo_Envase_Unidad AS EnvaseUd," & vbCrLf
         ' Each valuation method selects the columns that the loop below expects. Valuations 3 and
         ' 4 compute Precio later from the amount columns instead of reading it here.
@@ -61,14 +61,14 @@ Partial Public Class StockSummaryBuilder
                 sSQL_select1 &= "Articulos.UPC AS Precio, Articulos.PMC as PMCAux"
             Case 3
                 sSQL_select1 &= "(SELECT SUM(Precio_Total) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) AS ImportePMC," & vbCrLf
-                sSQL_select1 &= "(SELECT SUM(Total) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS ImportePMC2"
+                sSQL_select1 &= "(SELECT SUM(Total) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS ImportePMC2"
             Case 4
                 sSQL_select1 &= "(SELECT SUM(Precio_Total) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) AS ImportePMC," & vbCrLf
-                sSQL_select1 &= "(SELECT SUM(Total) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS ImportePMC2," & vbCrLf
+                sSQL_select1 &= "(SELECT SUM(Total) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) AS ImportePMC2," & vbCrLf
                 ' TOP(1) with this ordering picks the most recent purchase line up to the
                 ' inventory date. The CASE keeps a line with zero units from causing a division by
                 ' zero.
-                sSQL_select1 &= "(SELECT TOP(1) (CASE (Uds * Coeficiente) WHEN 0 THEN 0 ELSE Total / (Uds * Coeficiente) END) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & ") ORDER BY Fecha DESC, Codigo DESC, Linea DESC) AS ImporteUPC"
+                sSQL_select1 &= "(SELECT TOP(1) (CASE (Uds * Coeficiente) WHEN 0 THEN 0 ELSE Total / (Uds * Coeficiente) END) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & ") ORDER BY Fecha DESC, Codigo DESC, Linea DESC) AS ImporteUPC"
             Case 5
                 ' Valuations 5 and 6 take per-warehouse prices from the first Articulos_Stock
                 ' line, instead of the article-wide prices used by 1 and 2.
@@ -100,15 +100,15 @@ Partial Public Class StockSummaryBuilder
         ' appear in every warehouse. SUM over no rows is NULL, so a pair is kept only if it has at
         ' least one movement of any kind.
         sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
-        sSQL_where1 &= "NOT (SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL " & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds >= 0 AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds < 0 AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL OR" & vbCrLf
+        sSQL_where1 &= "NOT (SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & zSQL.FechaEntre("Fecha", FechaMinima, FechaInventario) & " )) IS NULL " & vbCrLf
         sSQL_where1 &= ")" & vbCrLf
 
         'campos a seleccionar

@@ -37,28 +37,28 @@ Partial Public Class StockSummaryBuilder
         sqlSelect += "(SELECT SUM(Uds) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) AS UI," & vbNewLine
 
         '**** Unidades Compradas
-        sqlSelect += "(SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UC," & vbNewLine
+        sqlSelect += "(SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UC," & vbNewLine
 
         '**** Uidades Regularizadas
-        sqlSelect += "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS URI," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS URI," & vbNewLine
         ' Only negative quantities are summed, so URO is negative or NULL, never positive. URI
         ' takes the zero and positive lines.
-        sqlSelect += "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS URO," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS URO," & vbNewLine
 
         '**** Fabricaciones
-        sqlSelect += "(SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UFI," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds >= 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UFI," & vbNewLine
         ' As with URO, UFO is a sum of negative quantities or NULL.
-        sqlSelect += "(SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UFO," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds < 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UFO," & vbNewLine
 
         '**** Unidades Traspasadas
-        sqlSelect += "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UTI," & vbNewLine
-        sqlSelect += "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UTO," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UTI," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UTO," & vbNewLine
 
         '**** Reduce Stock Real Por Ventas "UV"
-        sqlSelect += "(SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UV," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UV," & vbNewLine
 
         '**** Reduce Stock Real Por Albaranes de Venta
-        sqlSelect += "(SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UG," & vbNewLine
+        sqlSelect += "(SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UG," & vbNewLine
 
         '**** Envases
         sqlSelect += "Articulos.Tipo_Envase_Unidad AS EnvaseUd," & vbNewLine
@@ -76,14 +76,14 @@ Partial Public Class StockSummaryBuilder
                 ' to fechaDesde..fechaHasta. The average therefore mixes all opening stock with
                 ' in-range purchases only.
                 sqlSelect += "(SELECT SUM(Precio_Total) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) AS ImportePMC," & vbNewLine
-                sqlSelect += "(SELECT SUM(Total) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS ImportePMC2"
+                sqlSelect += "(SELECT SUM(Total) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS ImportePMC2"
             Case 4      'Calculos Entradas FNP
                 sqlSelect += "(SELECT SUM(Precio_Total) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) AS ImportePMC," & vbNewLine
-                sqlSelect += "(SELECT SUM(Total) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS ImportePMC2," & vbNewLine
+                sqlSelect += "(SELECT SUM(Total) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS ImportePMC2," & vbNewLine
                 ' Unit cost of the latest in-range purchase line, ordered by Fecha, then Codigo,
                 ' then Linea. It yields 0 when Uds * Coeficiente is 0. The divisor leaves out
                 ' Uds_Regaladas, unlike UC.
-                sqlSelect += "(SELECT TOP(1) (CASE (Uds * Coeficiente) WHEN 0 THEN 0 ELSE Total / (Uds * Coeficiente) END) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & ") ORDER BY Fecha DESC, Codigo DESC, Linea DESC) AS ImporteUPC"
+                sqlSelect += "(SELECT TOP(1) (CASE (Uds * Coeficiente) WHEN 0 THEN 0 ELSE Total / (Uds * Coeficiente) END) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & ") ORDER BY Fecha DESC, Codigo DESC, Linea DESC) AS ImporteUPC"
             Case 5      'Precio Ultima Venta PMC
                 ' TOP(1) ... ORDER BY Linea takes the stock line with the lowest Linea for the
                 ' article and warehouse.
@@ -125,15 +125,15 @@ Partial Public Class StockSummaryBuilder
         ' least one movement. Opening stock is included and is not date-filtered. Without it the
         ' Articulos x Almacenes cross join returns every combination.
         sqlWhere += "NOT (SELECT SUM(Uds) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL " & vbNewLine
+        sqlWhere += "NOT (SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds >= 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM Fabricaciones_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Fabricaciones_Lineas.Almacen = Almacenes.Codigo AND Fabricaciones_Lineas.Uds < 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL " & vbNewLine
         sqlWhere += ")" & vbNewLine
 
         '*** GROUP BY **********************************
@@ -392,21 +392,21 @@ Partial Public Class StockSummaryBuilder
         sqlSelect += "(SELECT SUM(Uds) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) AS UI," & vbNewLine
 
         '**** Unidades Compradas
-        sqlSelect += "(SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UC," & vbNewLine
+        sqlSelect += "(SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UC," & vbNewLine
 
         '**** Uidades Regularizadas
-        sqlSelect += "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS URI," & vbNewLine
-        sqlSelect += "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS URO," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS URI," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS URO," & vbNewLine
 
         '**** Unidades Traspasadas
-        sqlSelect += "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UTI," & vbNewLine
-        sqlSelect += "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UTO," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UTI," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UTO," & vbNewLine
 
         '**** Reduce Stock Real Por Ventas "UV"
-        sqlSelect += "(SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UVenta," & vbNewLine
+        sqlSelect += "(SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UVenta," & vbNewLine
 
         '**** Reduce Stock Real Por Albaranes de Venta
-        sqlSelect += "(SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UAlbaV," & vbNewLine
+        sqlSelect += "(SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) AS UAlbaV," & vbNewLine
 
 
         '*** PreciosArtículo ***********
@@ -430,13 +430,13 @@ Partial Public Class StockSummaryBuilder
         'No mostrar filas en blanco
         sqlWhere += "(" & vbNewLine
         sqlWhere += "NOT (SELECT SUM(Uds) FROM StockInicial_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND StockInicial_Lineas.Almacen = Almacenes.Codigo)) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
-        sqlWhere += "NOT (SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL " & vbNewLine
+        sqlWhere += "NOT (SELECT SUM((Uds + Uds_Regaladas) * Coeficiente) FROM AlbaranesC_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND Cod_Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds >= 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM Regularizaciones_Sublineas WHERE (Cod_Articulo = Articulos.Codigo AND Regularizaciones_Sublineas.Almacen = Almacenes.Codigo AND Regularizaciones_Sublineas.Uds < 0 AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Entrada = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM TraspasoAlmacenes_Lineas WHERE (Cod_Articulo = Articulos.Codigo AND TraspasoAlmacenes_Lineas.Alma_Salida = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Uds) FROM Ventas_Movimientos_Stock WHERE (Articulo = Articulos.Codigo AND Ventas_Movimientos_Stock.Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL OR" & vbNewLine
+        sqlWhere += "NOT (SELECT SUM(Unidades) FROM AlbaranesVenta_SubLineas_Stock WHERE (Articulo = Articulos.Codigo AND AlbaranesVenta_SubLineas_Stock.Almacen = Almacenes.Codigo AND " & CapaUtil.zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " )) IS NULL " & vbNewLine
         sqlWhere += ")" & vbNewLine
 
         '*** GROUP BY *************************************

@@ -42,8 +42,8 @@ Partial Public Class StockSummaryBuilder
 		Sql &= "    Importe_Compras = 0, "
 		Sql &= "    PMC = 0, "
 		Sql &= "    UPC = 0, "
-		' The last purchase date goes back to SqlHelper's minimum date rather than being cleared.
-		Sql &= "    UltimaFechaUPC = " & SqlHelper.Fecha(SqlHelper.FechaMinima) & ", "
+		' The last purchase date goes back to zSQL's minimum date rather than being cleared.
+		Sql &= "    UltimaFechaUPC = " & zSQL.Fecha(zSQL.FechaMinima) & ", "
 		Sql &= "    UDto = 0,"
 		Sql &= "    Importe_Traspasos = 0"
 		Adaptador.EjecutarEscalar(Sql)
@@ -301,7 +301,7 @@ Partial Public Class StockSummaryBuilder
 		Dim ClaveAlbaran As String
 		Dim NumAlbaran As Decimal
 
-		Adaptador.Fill(AlbaranesCTmp, "*", "AlbaranesC_Cabecera", SqlHelper.FechaIgual("Fecha_Albaran", fecha), "Serie_Albaran,Codigo", False, True, "")
+		Adaptador.Fill(AlbaranesCTmp, "*", "AlbaranesC_Cabecera", zSQL.FechaIgual("Fecha_Albaran", fecha), "Serie_Albaran,Codigo", False, True, "")
 		For Each RLinPost As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow In AlbaranesCTmp.Select
 			With RLinPost
 				ClaveAlbaran = .Serie_Albaran
@@ -322,7 +322,7 @@ Partial Public Class StockSummaryBuilder
 		Dim b_TraspasoAlmacenes_Cabecera As New CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_CabeceraDataTable
 		Dim TraspAlmacenesCPost As New WarehouseTransfer(True)
 		Dim FechaTraspaso As Date
-		Adaptador.Fill(b_TraspasoAlmacenes_Cabecera, "*", "TraspasoAlmacenes_Cabecera", SqlHelper.FechaIgual("Fecha", fecha), "Fecha", False, True, "")
+		Adaptador.Fill(b_TraspasoAlmacenes_Cabecera, "*", "TraspasoAlmacenes_Cabecera", zSQL.FechaIgual("Fecha", fecha), "Fecha", False, True, "")
 		For Each RLinPost As CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_CabeceraRow In b_TraspasoAlmacenes_Cabecera.Select
 			FechaTraspaso = RLinPost.Fecha
 			If TraspAlmacenesCPost.Leer(FechaTraspaso) Then
@@ -338,7 +338,7 @@ Partial Public Class StockSummaryBuilder
 		Dim b_Regularizaciones_Cabecera As New CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_CabeceraDataTable
 		Dim RegularizPost As New LineItemValidator(True)
 		Dim FechaRegulariz As Date
-		Adaptador.Fill(b_Regularizaciones_Cabecera, "*", "Regularizaciones_Cabecera", SqlHelper.FechaIgual("Fecha", fecha), "Fecha", False, True, "")
+		Adaptador.Fill(b_Regularizaciones_Cabecera, "*", "Regularizaciones_Cabecera", zSQL.FechaIgual("Fecha", fecha), "Fecha", False, True, "")
 		For Each RLinPost As CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_CabeceraRow In b_Regularizaciones_Cabecera.Select
 			FechaRegulariz = RLinPost.Fecha
 			If RegularizPost.Leer(FechaRegulariz) Then
@@ -359,7 +359,7 @@ Partial Public Class StockSummaryBuilder
 		Dim AlbVtasPost As New SalesNoteMaintenance(True, False)
 		Dim ClaveAlbaranVta As String
 		Dim NumAlbaranVta As Decimal
-		Adaptador.Fill(b_AlbaranesVta_Cabecera, "*", "AlbaranesVenta_Cabecera", SqlHelper.FechaIgual("Fecha_Albaran", fecha), "Serie,Num_Albaran", False, True, "")
+		Adaptador.Fill(b_AlbaranesVta_Cabecera, "*", "AlbaranesVenta_Cabecera", zSQL.FechaIgual("Fecha_Albaran", fecha), "Serie,Num_Albaran", False, True, "")
 		For Each RLinPost As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraRow In b_AlbaranesVta_Cabecera.Select
 			With RLinPost
 				ClaveAlbaranVta = .Serie
@@ -383,7 +383,7 @@ Partial Public Class StockSummaryBuilder
 
 		' Stock movements on the date add their articles even when no document of that day lists
 		' them.
-		Call Adaptador.Fill(tablaMovs, "*", "Ventas_Movimientos_Stock", SqlHelper.FechaIgual("Fecha", fecha), "Fecha", False, True, "")
+		Call Adaptador.Fill(tablaMovs, "*", "Ventas_Movimientos_Stock", zSQL.FechaIgual("Fecha", fecha), "Fecha", False, True, "")
 		For Each rw As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_StockRow In tablaMovs.Select
 			numMovs += 1
 			CodArticulo = rw.Articulo
@@ -411,7 +411,7 @@ Partial Public Class StockSummaryBuilder
 			Sql &= "    Importe_Compras = 0, "
 			Sql &= "    PMC = 0, "
 			Sql &= "    UPC = 0, "
-			Sql &= "    UltimaFechaUPC = " & SqlHelper.Fecha(SqlHelper.FechaMinima) & ", "
+			Sql &= "    UltimaFechaUPC = " & zSQL.Fecha(zSQL.FechaMinima) & ", "
 			Sql &= "    UDto = 0,"
 			Sql &= "    Importe_Traspasos = 0"
 			Sql &= "WHERE Codigo = " & CodArticulo.ToString

@@ -52,7 +52,7 @@ Partial Public Class StockSummaryBuilder
                 ' as text, so only whole-number codes produce the same SQL under every culture.
                 where = "AlbaranesC_Lineas.Cod_Articulo >= " & articulo_desde & " AND  AlbaranesC_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesC_Lineas.Cod_Almacen >= " & codAlmacen_desde & " AND AlbaranesC_Lineas.Cod_Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 ' The sort column is the grouped column, so it is allowed by GROUP BY.
@@ -80,7 +80,7 @@ Partial Public Class StockSummaryBuilder
                 ' Summary sales lines keep the warehouse in Almacen rather than Cod_Almacen.
                 where = "ResumenVentas_Lineas.Cod_Articulo >= " & articulo_desde & " AND ResumenVentas_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "ResumenVentas_Lineas.Almacen >= " & codAlmacen_desde & " AND ResumenVentas_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "ResumenVentas_Lineas.Cod_Articulo"
@@ -102,7 +102,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesVenta_Lineas.Articulo >= " & articulo_desde & " AND AlbaranesVenta_Lineas.Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesVenta_Lineas.Almacen >= " & codAlmacen_desde & " AND AlbaranesVenta_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesVenta_Lineas.Articulo"
@@ -263,7 +263,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesC_Lineas.Cod_Articulo >= " & articulo_desde & " AND  AlbaranesC_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesC_Lineas.Cod_Almacen >= " & codAlmacen_desde & " AND AlbaranesC_Lineas.Cod_Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesC_Lineas.Cod_Articulo"
@@ -296,7 +296,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "ResumenVentas_Lineas.Cod_Articulo >= " & articulo_desde & " AND ResumenVentas_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "ResumenVentas_Lineas.Almacen >= " & codAlmacen_desde & " AND ResumenVentas_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "ResumenVentas_Lineas.Cod_Articulo"
@@ -326,7 +326,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesVenta_Lineas.Articulo >= " & articulo_desde & " AND AlbaranesVenta_Lineas.Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesVenta_Lineas.Almacen >= " & codAlmacen_desde & " AND AlbaranesVenta_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesVenta_Lineas.Articulo"
@@ -504,7 +504,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesC_Lineas.Cod_Articulo >= " & articulo_desde & " AND  AlbaranesC_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesC_Lineas.Cod_Almacen >= " & codAlmacen_desde & " AND AlbaranesC_Lineas.Cod_Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesC_Lineas.Cod_Articulo"
@@ -531,7 +531,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "ResumenVentas_Lineas.Cod_Articulo >= " & articulo_desde & " AND ResumenVentas_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "ResumenVentas_Lineas.Almacen >= " & codAlmacen_desde & " AND ResumenVentas_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "ResumenVentas_Lineas.Cod_Articulo"
@@ -557,7 +557,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesVenta_Lineas.Articulo >= " & articulo_desde & " AND AlbaranesVenta_Lineas.Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesVenta_Lineas.Almacen >= " & codAlmacen_desde & " AND AlbaranesVenta_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesVenta_Lineas.Articulo"
@@ -718,7 +718,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesC_Lineas.Cod_Articulo >= " & articulo_desde & " AND  AlbaranesC_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesC_Lineas.Cod_Almacen >= " & codAlmacen_desde & " AND AlbaranesC_Lineas.Cod_Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesC_Lineas.Cod_Articulo"
@@ -748,7 +748,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "ResumenVentas_Lineas.Cod_Articulo >= " & articulo_desde & " AND ResumenVentas_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "ResumenVentas_Lineas.Almacen >= " & codAlmacen_desde & " AND ResumenVentas_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "ResumenVentas_Lineas.Cod_Articulo"
@@ -778,7 +778,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesVenta_Lineas.Articulo >= " & articulo_desde & " AND AlbaranesVenta_Lineas.Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesVenta_Lineas.Almacen >= " & codAlmacen_desde & " AND AlbaranesVenta_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesVenta_Lineas.Articulo"
@@ -969,7 +969,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesC_Lineas.Cod_Articulo >= " & articulo_desde & " AND  AlbaranesC_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesC_Lineas.Cod_Almacen >= " & codAlmacen_desde & " AND AlbaranesC_Lineas.Cod_Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesC_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesC_Lineas.Cod_Articulo"
@@ -996,7 +996,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "ResumenVentas_Lineas.Cod_Articulo >= " & articulo_desde & " AND ResumenVentas_Lineas.Cod_Articulo <= " & articulo_hasta & " AND "
                 where += "ResumenVentas_Lineas.Almacen >= " & codAlmacen_desde & " AND ResumenVentas_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("ResumenVentas_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "ResumenVentas_Lineas.Cod_Articulo"
@@ -1022,7 +1022,7 @@ Partial Public Class StockSummaryBuilder
 
                 where = "AlbaranesVenta_Lineas.Articulo >= " & articulo_desde & " AND AlbaranesVenta_Lineas.Articulo <= " & articulo_hasta & " AND "
                 where += "AlbaranesVenta_Lineas.Almacen >= " & codAlmacen_desde & " AND AlbaranesVenta_Lineas.Almacen <= " & codAlmacen_hasta & " AND "
-                where += SqlHelper.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
+                where += zSQL.FechaEntre("AlbaranesVenta_Lineas.Fecha", fecha_desde, fecha_hasta)
                 where += " AND Articulos.Articulo_Inactivo='False'"
 
                 order = "AlbaranesVenta_Lineas.Articulo"

@@ -78,7 +78,7 @@ Partial Public Class StockSummaryBuilder
         For index = 1 To terminalsFrom.GetUpperBound(0)
             fieldList = "*"
             tableName = "ResumenVentas_Lineas"
-            filter = CapaUtil.SqlHelper.FechaEntre("Fecha", dateFrom, dateTo)
+            filter = CapaUtil.zSQL.FechaEntre("Fecha", dateFrom, dateTo)
             filter &= " AND "
             filter &= "Terminal >= " & CStr(terminalsFrom(index)) & " AND Terminal <= " & CStr(terminalsTo(index))
             linesAdapter.Fill(salesLines, fieldList, tableName, filter, "", False, False, "")
@@ -112,7 +112,7 @@ Partial Public Class StockSummaryBuilder
                 tableName = "ResumenVentas_Sublineas"
                 ' Sublines are matched to this sales line by date, terminal, article and line
                 ' number.
-                filter = CapaUtil.SqlHelper.FechaIgual("Fecha", salesLine.Fecha)
+                filter = CapaUtil.zSQL.FechaIgual("Fecha", salesLine.Fecha)
                 filter &= " AND "
                 filter &= "Terminal = " & CStr(salesLine.Terminal)
                 filter &= " AND "

@@ -56,9 +56,9 @@ Partial Public Class StockSummaryBuilder
                 filaStockInicial = filas(indiceStock)
                 fila = raster.NewDTRasterRow
                 fila.CodArticulo = filaStockInicial.Cod_Articulo
-                ' Opening stock lines get SqlHelper.FechaMinima as their date instead of a date
+                ' Opening stock lines get zSQL.FechaMinima as their date instead of a date
                 ' read from the line.
-                fila.Fecha = SqlHelper.FechaMinima()
+                fila.Fecha = zSQL.FechaMinima()
                 ' Tipo numbers the source of each row: 1 opening stock, 2 purchase delivery lines,
                 ' 3 transfers, 4 adjustments, 5 production, 6 tickets, 7 ticket returns.
                 fila.Tipo = 1 'Stock Inicial
@@ -81,7 +81,7 @@ Partial Public Class StockSummaryBuilder
         tabla = "AlbaranesC_Lineas"
         ' The article bounds are inclusive. If articuloDesde is above articuloHasta, no rows
         ' match.
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta)
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta)
         orden = "Fecha,Cod_Articulo,Serie_Albaran,AlbaranesC_Lineas.Codigo,Linea"
         adaptador.Fill(dtAlbaranes, campos, tabla, filtro, orden, False, True, "")
         ' Rows are added block by block, in the order of the sources. Within a block they follow
@@ -109,7 +109,7 @@ Partial Public Class StockSummaryBuilder
         'Traspaso Almacenes
         campos = "*"
         tabla = "TraspasoAlmacenes_Lineas"
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta)
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta)
         orden = "Fecha,Cod_Articulo,Linea"
         adaptador.Fill(dtTraspasos, campos, tabla, filtro, orden, False, True, "")
         filas = dtTraspasos.Select
@@ -134,7 +134,7 @@ Partial Public Class StockSummaryBuilder
         'Regularizaciones
         campos = "*"
         tabla = "Regularizaciones_Sublineas"
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta)
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta)
         orden = "Fecha,Cod_Articulo,Linea,Sublinea"
         adaptador.Fill(dtRegularizaciones, campos, tabla, filtro, orden, False, True, "")
         filas = dtRegularizaciones.Select
@@ -166,7 +166,7 @@ Partial Public Class StockSummaryBuilder
         'Fabricaciones
         campos = "*"
         tabla = "Fabricaciones_Lineas"
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta)
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta)
         orden = "Fecha,Cod_Articulo,Cod_Fabricacion,Linea"
         adaptador.Fill(dtFabricaciones, campos, tabla, filtro, orden, False, True, "")
         filas = dtFabricaciones.Select
@@ -201,7 +201,7 @@ Partial Public Class StockSummaryBuilder
         'Movimientos Tipo Tickets
         campos = "*"
         tabla = "Ventas_Movimientos_Stock"
-        filtro = "Articulo >= " & articuloDesde & " AND Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta)
+        filtro = "Articulo >= " & articuloDesde & " AND Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta)
         orden = "Fecha,Articulo,Almacen"
         adaptador.Fill(dtVentas, campos, tabla, filtro, orden, False, True, "")
         filas = dtVentas.Select
@@ -226,7 +226,7 @@ Partial Public Class StockSummaryBuilder
         'Movimientos Tipo Devolucion Tickets
         campos = "*"
         tabla = "AlbaranesVenta_SubLineas_Stock"
-        filtro = "Articulo >= " & articuloDesde & " AND Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta)
+        filtro = "Articulo >= " & articuloDesde & " AND Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta)
         orden = "Fecha,Articulo,Almacen"
         adaptador.Fill(dtDevoluciones, campos, tabla, filtro, orden, False, True, "")
         filas = dtDevoluciones.Select
@@ -295,7 +295,7 @@ Partial Public Class StockSummaryBuilder
                 filaStockInicial = filas(indiceStock)
                 fila = raster.NewDTRasterRow
                 fila.CodArticulo = filaStockInicial.Cod_Articulo
-                fila.Fecha = SqlHelper.FechaMinima()
+                fila.Fecha = zSQL.FechaMinima()
                 fila.Tipo = 1 'Stock Inicial
                 fila.Serie = New String(" ", 6)
                 fila.Codigo = 0
@@ -311,7 +311,7 @@ Partial Public Class StockSummaryBuilder
         'Movimientos Tipo Albaranes Compra Venta
         campos = "*"
         tabla = "AlbaranesC_Lineas"
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Cod_Almacen = '" & almacen & "'"
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Cod_Almacen = '" & almacen & "'"
         orden = "Fecha,Cod_Articulo,Serie_Albaran,AlbaranesC_Lineas.Codigo,Linea"
         adaptador.Fill(dtAlbaranes, campos, tabla, filtro, orden, False, True, "")
         filas = dtAlbaranes.Select
@@ -338,7 +338,7 @@ Partial Public Class StockSummaryBuilder
         tabla = "TraspasoAlmacenes_Lineas"
         ' First pass, for transfers entering this warehouse, kept positive. Without the warehouse
         ' columns, the sign is the only mark of direction.
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Alma_Entrada = '" & almacen & "'"
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Alma_Entrada = '" & almacen & "'"
         orden = "Fecha,Cod_Articulo,Linea"
         adaptador.Fill(dtTraspasos, campos, tabla, filtro, orden, False, True, "")
         filas = dtTraspasos.Select
@@ -363,7 +363,7 @@ Partial Public Class StockSummaryBuilder
         ' Second pass over the same table, for transfers leaving this warehouse. They get negated
         ' quantities, so the sum over both passes is the net transfer. A line whose entry and exit
         ' warehouse are both this one appears in both passes, as +n and -n.
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Alma_Salida = '" & almacen & "'"
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Alma_Salida = '" & almacen & "'"
         orden = "Fecha,Cod_Articulo,Linea"
         adaptador.Fill(dtTraspasos, campos, tabla, filtro, orden, False, True, "")
         filas = dtTraspasos.Select
@@ -386,7 +386,7 @@ Partial Public Class StockSummaryBuilder
         'Regularizaciones
         campos = "*"
         tabla = "Regularizaciones_Sublineas"
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Almacen = '" & almacen & "'"
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Almacen = '" & almacen & "'"
         orden = "Fecha,Cod_Articulo,Linea,Sublinea"
         adaptador.Fill(dtRegularizaciones, campos, tabla, filtro, orden, False, True, "")
         filas = dtRegularizaciones.Select
@@ -408,7 +408,7 @@ Partial Public Class StockSummaryBuilder
         'Fabricaciones
         campos = "*"
         tabla = "Fabricaciones_Lineas"
-        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Almacen = '" & almacen & "'"
+        filtro = "Cod_Articulo >= " & articuloDesde & " AND Cod_Articulo <= " & articuloHasta & " AND " & zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Almacen = '" & almacen & "'"
         orden = "Fecha,Cod_Articulo,Cod_Fabricacion,Linea"
         adaptador.Fill(dtFabricaciones, campos, tabla, filtro, orden, False, True, "")
         filas = dtFabricaciones.Select
@@ -433,7 +433,7 @@ Partial Public Class StockSummaryBuilder
         campos = "*"
         tabla = "Ventas_Movimientos_Stock"
         filtro = "Articulo >= " & articuloDesde & " AND Articulo <= " & articuloHasta & " AND " & _
-                                   SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & "AND Almacen = '" & almacen & "'"
+                                   zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & "AND Almacen = '" & almacen & "'"
         orden = "Fecha,Articulo,Almacen"
         adaptador.Fill(dtVentas, campos, tabla, filtro, orden, False, True, "")
         filas = dtVentas.Select
@@ -457,7 +457,7 @@ Partial Public Class StockSummaryBuilder
         campos = "*"
         tabla = "AlbaranesVenta_Sublineas_Stock"
         filtro = "Articulo >= " & articuloDesde & " AND Articulo <= " & articuloHasta & " AND " & _
-                                   SqlHelper.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Almacen = '" & almacen & "'"
+                                   zSQL.FechaEntre("Fecha", fechaDesde, fechaHasta) & " AND Almacen = '" & almacen & "'"
         orden = "Fecha,Articulo,Almacen"
         adaptador.Fill(dtDevoluciones, campos, tabla, filtro, orden, False, True, "")
         filas = dtDevoluciones.Select

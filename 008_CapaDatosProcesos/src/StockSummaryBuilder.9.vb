@@ -61,7 +61,7 @@ Partial Public Class StockSummaryBuilder
 
         SqlWhere = "AlbaranesC_Lineas.Cod_Articulo >= " & CodArticuloDesde & " AND  AlbaranesC_Lineas.Cod_Articulo <= " & CodArticuloHasta & " AND "
         SqlWhere &= "AlbaranesC_Lineas.Cod_Almacen >= " & CodAlmacenDesde & " AND AlbaranesC_Lineas.Cod_Almacen <= " & CodAlmacenHasta & " AND "
-        SqlWhere &= SqlHelper.FechaEntre("AlbaranesC_Lineas.Fecha", FechaDesde, FechaHasta)
+        SqlWhere &= zSQL.FechaEntre("AlbaranesC_Lineas.Fecha", FechaDesde, FechaHasta)
         ' The text after the date filter adds the grouping by article code that the SUM columns
         ' need, so each article comes back as one row. Its parentheses don't balance within this
         ' string. Change them only together with the way Fill puts the statement together.
@@ -87,7 +87,7 @@ Partial Public Class StockSummaryBuilder
 
         SqlWhere = "ResumenVentas_Lineas.Cod_Articulo >= " & CodArticuloDesde & " AND ResumenVentas_Lineas.Cod_Articulo <= " & CodArticuloHasta & " AND "
         SqlWhere &= "ResumenVentas_Lineas.Almacen >= " & CodAlmacenDesde & " AND ResumenVentas_Lineas.Almacen <= " & CodAlmacenHasta & " AND "
-        SqlWhere &= SqlHelper.FechaEntre("ResumenVentas_Lineas.Fecha", FechaDesde, FechaHasta)
+        SqlWhere &= zSQL.FechaEntre("ResumenVentas_Lineas.Fecha", FechaDesde, FechaHasta)
         SqlWhere = SqlWhere & vbCrLf & ") GROUP BY (Cod_Articulo"
 
         SqlGroup = "ResumenVentas_Lineas.Cod_Articulo"
@@ -110,7 +110,7 @@ Partial Public Class StockSummaryBuilder
 
         SqlWhere = "AlbaranesVenta_Lineas.Articulo >= " & CodArticuloDesde & " AND AlbaranesVenta_Lineas.Articulo <= " & CodArticuloHasta & " AND "
         SqlWhere &= "AlbaranesVenta_Lineas.Almacen >= " & CodAlmacenDesde & " AND AlbaranesVenta_Lineas.Almacen <= " & CodAlmacenHasta & " AND "
-        SqlWhere &= SqlHelper.FechaEntre("AlbaranesVenta_Lineas.Fecha", FechaDesde, FechaHasta)
+        SqlWhere &= zSQL.FechaEntre("AlbaranesVenta_Lineas.Fecha", FechaDesde, FechaHasta)
         SqlWhere = SqlWhere & vbCrLf & ") GROUP BY (Articulo"
 
         SqlGroup = "AlbaranesVenta_Lineas.Articulo"
@@ -309,7 +309,7 @@ Partial Public Class StockSummaryBuilder
 
         SqlWhere = "AlbaranesC_Lineas.Cod_Articulo >= " & CodArticuloDesde & " AND  AlbaranesC_Lineas.Cod_Articulo <= " & CodArticuloHasta & " AND "
         SqlWhere &= "AlbaranesC_Lineas.Cod_Almacen >= " & CodAlmacenDesde & " AND AlbaranesC_Lineas.Cod_Almacen <= " & CodAlmacenHasta & " AND "
-        SqlWhere &= SqlHelper.FechaEntre("AlbaranesC_Lineas.Fecha", FechaDesde, FechaHasta)
+        SqlWhere &= zSQL.FechaEntre("AlbaranesC_Lineas.Fecha", FechaDesde, FechaHasta)
         ' Same grouping text as in BuildStockSummary. Keep the parentheses in step with how Fill
         ' builds the statement.
         SqlWhere = SqlWhere & vbCrLf & ") GROUP BY (Cod_Articulo"
@@ -331,7 +331,7 @@ Partial Public Class StockSummaryBuilder
 
         SqlWhere = "ResumenVentas_Lineas.Cod_Articulo >= " & CodArticuloDesde & " AND ResumenVentas_Lineas.Cod_Articulo <= " & CodArticuloHasta & " AND "
         SqlWhere &= "ResumenVentas_Lineas.Almacen >= " & CodAlmacenDesde & " AND ResumenVentas_Lineas.Almacen <= " & CodAlmacenHasta & " AND "
-        SqlWhere &= SqlHelper.FechaEntre("ResumenVentas_Lineas.Fecha", FechaDesde, FechaHasta)
+        SqlWhere &= zSQL.FechaEntre("ResumenVentas_Lineas.Fecha", FechaDesde, FechaHasta)
         SqlWhere = SqlWhere & vbCrLf & ") GROUP BY (Cod_Articulo"
 
         SqlGroup = "ResumenVentas_Lineas.Cod_Articulo"
@@ -352,7 +352,7 @@ Partial Public Class StockSummaryBuilder
 
         SqlWhere = "AlbaranesVenta_Lineas.Articulo >= " & CodArticuloDesde & " AND AlbaranesVenta_Lineas.Articulo <= " & CodArticuloHasta & " AND "
         SqlWhere &= "AlbaranesVenta_Lineas.Almacen >= " & CodAlmacenDesde & " AND AlbaranesVenta_Lineas.Almacen <= " & CodAlmacenHasta & " AND "
-        SqlWhere &= SqlHelper.FechaEntre("AlbaranesVenta_Lineas.Fecha", FechaDesde, FechaHasta)
+        SqlWhere &= zSQL.FechaEntre("AlbaranesVenta_Lineas.Fecha", FechaDesde, FechaHasta)
         SqlWhere = SqlWhere & vbCrLf & ") GROUP BY (Articulo"
 
         SqlGroup = "AlbaranesVenta_Lineas.Articulo"

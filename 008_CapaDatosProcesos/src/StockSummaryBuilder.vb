@@ -137,7 +137,7 @@ Partial Public Class StockSummaryBuilder
                 Tot_PVP_SubLin = 0
                 Uds_SubLin = 0
 
-                For Each rowSublinea In dsResumen.ResumenVentas_Sublineas.Select("Fecha = " & SqlHelper.FechaMem(rowLinea.Fecha) & " AND Terminal = " & rowLinea.Terminal & " AND Cod_Articulo = " & rowLinea.Cod_Articulo & " AND Linea = " & rowLinea.Linea & " AND Tipo_Desglose_Sublinea = 1")
+                For Each rowSublinea In dsResumen.ResumenVentas_Sublineas.Select("Fecha = " & CapaUtil.zSQL.FechaMem(rowLinea.Fecha) & " AND Terminal = " & rowLinea.Terminal & " AND Cod_Articulo = " & rowLinea.Cod_Articulo & " AND Linea = " & rowLinea.Linea & " AND Tipo_Desglose_Sublinea = 1")
 
                     codArticulo = rowSublinea.Cod_Articulo_Sublinea
 
@@ -285,7 +285,7 @@ Partial Public Class StockSummaryBuilder
 
                 ' For types 3 to 6 the line has no movement of its own. Its breakdown type 2
                 ' components move the stock, and their costs add up to the line's cost.
-                For Each rowSublinea In dsResumen.ResumenVentas_Sublineas.Select("Fecha = " & SqlHelper.FechaMem(rowLinea.Fecha) & " AND Terminal = " & rowLinea.Terminal & " AND Cod_Articulo = " & rowLinea.Cod_Articulo & " AND Linea = " & rowLinea.Linea & " AND Tipo_Desglose_Sublinea = 2")
+                For Each rowSublinea In dsResumen.ResumenVentas_Sublineas.Select("Fecha = " & CapaUtil.zSQL.FechaMem(rowLinea.Fecha) & " AND Terminal = " & rowLinea.Terminal & " AND Cod_Articulo = " & rowLinea.Cod_Articulo & " AND Linea = " & rowLinea.Linea & " AND Tipo_Desglose_Sublinea = 2")
 
 
                     codArticulo = rowSublinea.Cod_Articulo_Sublinea
@@ -346,7 +346,7 @@ Partial Public Class StockSummaryBuilder
                 Uds_SubLin = 0
 
 
-                For Each rowSublinea In dsResumen.ResumenVentas_Sublineas.Select("Fecha = " & SqlHelper.FechaMem(rowLinea.Fecha) & " AND Terminal = " & rowLinea.Terminal & " AND Cod_Articulo = " & rowLinea.Cod_Articulo & " AND Linea = " & rowLinea.Linea & " AND Tipo_Desglose_Sublinea = 1")
+                For Each rowSublinea In dsResumen.ResumenVentas_Sublineas.Select("Fecha = " & CapaUtil.zSQL.FechaMem(rowLinea.Fecha) & " AND Terminal = " & rowLinea.Terminal & " AND Cod_Articulo = " & rowLinea.Cod_Articulo & " AND Linea = " & rowLinea.Linea & " AND Tipo_Desglose_Sublinea = 1")
 
                     codArticulo = rowSublinea.Cod_Articulo_Sublinea
 
@@ -425,7 +425,7 @@ Partial Public Class StockSummaryBuilder
         ' stock posting.
         If AppState.GeneralParams.Activar_Trazabilidad Then
 
-            taMovimientosLotes.Fill(v_tbVentas_Movimientos_Stock_Lotes, "*", "Ventas_Movimientos_Stock_Lotes", SqlHelper.FechaIgual("Fecha", fechaMovimiento), "", False, True, "")
+            taMovimientosLotes.Fill(v_tbVentas_Movimientos_Stock_Lotes, "*", "Ventas_Movimientos_Stock_Lotes", CapaUtil.zSQL.FechaIgual("Fecha", fechaMovimiento), "", False, True, "")
 
 
             ' Forces the first lot row to read its terminal again instead of relying on the last
@@ -444,7 +444,7 @@ Partial Public Class StockSummaryBuilder
                 ' Only the first matching line is checked. If it came from an external order and
                 ' the terminal has an external-order warehouse above 0, the lot leaves from that
                 ' warehouse.
-                For Each rowLinea In dsResumen.ResumenVentas_Lineas.Select(String.Format("Fecha = {0} AND Terminal = {1} AND Cod_Articulo = {2} AND Linea = {3}", SqlHelper.FechaMem(rowLote.Fecha), rowLote.Terminal, rowLote.Cod_Articulo, rowLote.Linea))
+                For Each rowLinea In dsResumen.ResumenVentas_Lineas.Select(String.Format("Fecha = {0} AND Terminal = {1} AND Cod_Articulo = {2} AND Linea = {3}", CapaUtil.zSQL.FechaMem(rowLote.Fecha), rowLote.Terminal, rowLote.Cod_Articulo, rowLote.Linea))
                     If rowLinea.Weblink AndAlso validadorTerminal.Terminal.Almacen_Salida_Comandas_Externas > 0 Then
                         rowLote.Almacen = validadorTerminal.Terminal.Almacen_Salida_Comandas_Externas
                     End If

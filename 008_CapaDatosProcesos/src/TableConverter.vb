@@ -14,7 +14,7 @@ Partial Public Class TableConverter
         Dim fSerie_Factura As String
         ' This branch reads diTablaAuxiliar, which the FacturasVenta_Cabecera branch fills.
         ' Invoice headers therefore have to be converted before albaran headers for real dates to
-        ' be found. An albaran whose invoice was not seen gets SqlHelper.FechaMinima.
+        ' be found. An albaran whose invoice was not seen gets zSQL.FechaMinima.
         If NombreTabla = "AlbaranesVenta_Cabecera" Then
             For Each rowReg As DataRow In Tabla.Select
                 fSerie_Factura = String.Concat(Instancia.ItemString(rowReg, "Serie_Factura", ""), "<->", Instancia.ItemString(rowReg, "Numero_Factura", ""))
@@ -23,7 +23,7 @@ Partial Public Class TableConverter
                     Dim rFecha As Date = diTablaAuxiliar(fSerie_Factura)
                     Instancia.ItemFecha(rowReg, "FechaOperacion_Factura") = rFecha
                 Else
-                    Instancia.ItemFecha(rowReg, "FechaOperacion_Factura") = SqlHelper.FechaMinima
+                    Instancia.ItemFecha(rowReg, "FechaOperacion_Factura") = zSQL.FechaMinima
                 End If
             Next
         End If
@@ -419,10 +419,10 @@ Partial Public Class TableConverter
                 Dim fFormaPago As String
 
                 ' Each of the six slots becomes one due-date row, but only when its payment code
-                ' is non-zero and its date is later than SqlHelper.FechaMinima. The row number is
+                ' is non-zero and its date is later than zSQL.FechaMinima. The row number is
                 ' 100 plus the slot, and a skipped slot leaves a gap: slots 1 and 3 give rows 101
                 ' and 103.
-                If (fFP1 <> 0) AndAlso (fFe1 > SqlHelper.FechaMinima) Then
+                If (fFP1 <> 0) AndAlso (fFe1 > zSQL.FechaMinima) Then
                     If dicFormasPagoMigrar.ContainsKey(fFP1) Then
                         fFormaPago = dicFormasPagoMigrar(fFP1)
                     Else
@@ -433,7 +433,7 @@ Partial Public Class TableConverter
                     mTBFacturasCVtos.AddFacturasC_VtosRow(Serie, Numero, 101, fFe1, fIm1, False, fFP1, fFormaPago, 0D, True, cliente, fFe1, "", False, "")
                 End If
 
-                If (fFP2 <> 0) AndAlso (fFe2 > SqlHelper.FechaMinima) Then
+                If (fFP2 <> 0) AndAlso (fFe2 > zSQL.FechaMinima) Then
                     If dicFormasPagoMigrar.ContainsKey(fFP2) Then
                         fFormaPago = dicFormasPagoMigrar(fFP2)
                     Else
@@ -442,7 +442,7 @@ Partial Public Class TableConverter
                     mTBFacturasCVtos.AddFacturasC_VtosRow(Serie, Numero, 102, fFe2, fIm2, False, fFP2, fFormaPago, 0D, True, cliente, fFe2, "", False, "")
                 End If
 
-                If (fFP3 <> 0) AndAlso (fFe3 > SqlHelper.FechaMinima) Then
+                If (fFP3 <> 0) AndAlso (fFe3 > zSQL.FechaMinima) Then
                     If dicFormasPagoMigrar.ContainsKey(fFP3) Then
                         fFormaPago = dicFormasPagoMigrar(fFP3)
                     Else
@@ -451,7 +451,7 @@ Partial Public Class TableConverter
                     mTBFacturasCVtos.AddFacturasC_VtosRow(Serie, Numero, 103, fFe3, fIm3, False, fFP3, fFormaPago, 0D, True, cliente, fFe3, "", False, "")
                 End If
 
-                If (fFP4 <> 0) AndAlso (fFe4 > SqlHelper.FechaMinima) Then
+                If (fFP4 <> 0) AndAlso (fFe4 > zSQL.FechaMinima) Then
                     If dicFormasPagoMigrar.ContainsKey(fFP4) Then
                         fFormaPago = dicFormasPagoMigrar(fFP4)
                     Else
@@ -460,7 +460,7 @@ Partial Public Class TableConverter
                     mTBFacturasCVtos.AddFacturasC_VtosRow(Serie, Numero, 104, fFe4, fIm4, False, fFP4, fFormaPago, 0D, True, cliente, fFe4, "", False, "")
                 End If
 
-                If (fFP5 <> 0) AndAlso (fFe5 > SqlHelper.FechaMinima) Then
+                If (fFP5 <> 0) AndAlso (fFe5 > zSQL.FechaMinima) Then
                     If dicFormasPagoMigrar.ContainsKey(fFP5) Then
                         fFormaPago = dicFormasPagoMigrar(fFP5)
                     Else
@@ -469,7 +469,7 @@ Partial Public Class TableConverter
                     mTBFacturasCVtos.AddFacturasC_VtosRow(Serie, Numero, 105, fFe5, fIm5, False, fFP5, fFormaPago, 0D, True, cliente, fFe5, "", False, "")
                 End If
 
-                If (fFP6 <> 0) AndAlso (fFe6 > SqlHelper.FechaMinima) Then
+                If (fFP6 <> 0) AndAlso (fFe6 > zSQL.FechaMinima) Then
                     If dicFormasPagoMigrar.ContainsKey(fFP6) Then
                         fFormaPago = dicFormasPagoMigrar(fFP6)
                     Else
@@ -667,7 +667,7 @@ Partial Public Class TableConverter
                     Instancia.ItemString(rowReg, "CodigoDepartamento") = ""
                     Instancia.ItemString(rowReg, "CodigoSeccion") = ""
                     ' Config_PGC_Gestion is matched by the row's text serie, not by terminal.
-                    For Each rowExtraParamX In dsExtraParam.ConfigPGC_ExtraParams.Select(String.Concat("Serie = ", SqlHelper.Cadena(fSerie)))
+                    For Each rowExtraParamX In dsExtraParam.ConfigPGC_ExtraParams.Select(String.Concat("Serie = ", zSQL.Cadena(fSerie)))
                         Instancia.ItemInteger(rowReg, "CodigoEmpresa") = rowExtraParamX.CodigoEmpresa
                         Instancia.ItemString(rowReg, "CodigoCanal") = rowExtraParamX.CodigoCanal
                         Instancia.ItemString(rowReg, "IdDelegacion") = rowExtraParamX.IdDelegacion
@@ -700,7 +700,7 @@ Partial Public Class TableConverter
                     Instancia.ItemString(rowReg, "CodigoSeccion") = ""
                     ' Compras rows match their Num_Serie_Compras against the Serie column of the
                     ' file.
-                    For Each rowExtraParamX In dsExtraParam.ConfigPGC_ExtraParams.Select(String.Concat("Serie = ", SqlHelper.Cadena(fSerieCompras)))
+                    For Each rowExtraParamX In dsExtraParam.ConfigPGC_ExtraParams.Select(String.Concat("Serie = ", zSQL.Cadena(fSerieCompras)))
                         Instancia.ItemInteger(rowReg, "CodigoEmpresa") = rowExtraParamX.CodigoEmpresa
                         Instancia.ItemString(rowReg, "CodigoCanal") = rowExtraParamX.CodigoCanal
                         Instancia.ItemString(rowReg, "IdDelegacion") = rowExtraParamX.IdDelegacion

@@ -8,8 +8,8 @@ Partial Public Class TariffHeaderMaintenance
     ''' </summary>
     Protected Overrides Sub ValoresInicialesCabecera(ByRef row As DataRow)
         ageh.Codigo = 1
-        ' The change date starts at the latest date SqlHelper.FechaMaxima gives.
-        ageh.FechaModificacion = SqlHelper.FechaMaxima()
+        ' The change date starts at the latest date CapaUtil.zSQL.FechaMaxima gives.
+        ageh.FechaModificacion = CapaUtil.zSQL.FechaMaxima()
         ' Password is numeric, and zero means no password.
         ageh.Password = 0
         ageh.TodosSegunSeleccion = 0

@@ -637,9 +637,9 @@ Partial Public Class TerminalMaintenanceValidator
             DatosTerminal.Activar_FastFood_Auto = False                 '8910 Activar Fast Food Automático
             DatosTerminal.Activar_Fondo_Espera = False                  '9181 Activar Fondo de Espera
             DatosTerminal.Fondo_Espera_Salon_Imagen = 0                 '9182 Salón por defecto
-            DatosTerminal.Fondo_Espera_Tiempo_Activacion = SqlHelper.FechaMinima()     '9183 Poner default como en BD
+            DatosTerminal.Fondo_Espera_Tiempo_Activacion = zSQL.FechaMinima()     '9183 Poner default como en BD
             DatosTerminal.Fondo_Espera_Ruta_Imagen = ""                 '9184 Ruta de la imágen
-            DatosTerminal.Tiempo_Bloqueo_Automatico = SqlHelper.FechaMinima()          '9185 Poner default como en BD
+            DatosTerminal.Tiempo_Bloqueo_Automatico = zSQL.FechaMinima()          '9185 Poner default como en BD
             DatosTerminal.Password_Bloqueo = ""                         '9186 Password
             DatosTerminal.No_Cerrar_Turno_Si_Mesa_Con_Saldo = False     '21092 No permitir cerrar caja si hay tickets con SDO sin la FPSDO
             DatosTerminal.Activar_Diseno_Barra = False                  '8772 Manejo de Dise¤os pantalla barra
@@ -814,11 +814,11 @@ Partial Public Class TerminalMaintenanceValidator
             DatosTerminal.Asignar_CPCli_A_CodInformativo = False             '18262
             DatosTerminal.Activar_Fondo_Espera = False                       '8952 Activar Fondo de Espera
             DatosTerminal.Fondo_Espera_Salon_Imagen = 0                      '8952 Salón por defecto
-            DatosTerminal.Fondo_Espera_Tiempo_Activacion = SqlHelper.FechaMinima()   '8952 Poner default como en BD
+            DatosTerminal.Fondo_Espera_Tiempo_Activacion = zSQL.FechaMinima()   '8952 Poner default como en BD
             DatosTerminal.Fondo_Espera_Ruta_Imagen = ""                      '8952 Ruta de la imágen
             DatosTerminal.Empleado_Grafico = False                           '9128 Empleado gráfico
             DatosTerminal.Empleados_Solo_Con_Dispositivo = False             '9128 Solo Con Dispositivo
-            DatosTerminal.Tiempo_Bloqueo_Automatico = SqlHelper.FechaMinima()        '9264 Poner default como en BD
+            DatosTerminal.Tiempo_Bloqueo_Automatico = zSQL.FechaMinima()        '9264 Poner default como en BD
             ' Already in the four-digit form that the Password_Bloqueo check pads to.
             DatosTerminal.Password_Bloqueo = "0000"                          '9186 Password
             DatosTerminal.Opcion_AnularApuntesCaja = 1                       '10259 Opción por defecto en Anular apuntes de caja
@@ -842,7 +842,7 @@ Partial Public Class TerminalMaintenanceValidator
             DatosTerminal.Codigo_Comunicaciones = 0                          '29274 Código Login de comunicaciones de Vending
             DatosTerminal.Codigo_TerminalComunicaciones = 0                  '29274 Código primer terminal que encontraremos de Vending
             DatosTerminal.Vending_TipoCierre = 0                             '29274 Tipo de Cierre: Automático en una hora concreta, manual y by pass
-            DatosTerminal.Vending_HoraCierreAutomatico = SqlHelper.FechaMinima()     '29274 Hora en que se cierra automáticamente
+            DatosTerminal.Vending_HoraCierreAutomatico = zSQL.FechaMinima()     '29274 Hora en que se cierra automáticamente
             DatosTerminal.Activar_Diseno_Barra = False                       '8772 Utiliza los dise¤os de pantalla de barra al indiv.
             DatosTerminal.Referencia_TicAparcado = 0                         '10334 Referencia para los tickets aparcados
             DatosTerminal.AlRecuperar_TicAparcado = 1                        '10334 Al recuperar tic. aparcado"", "Recuperar"

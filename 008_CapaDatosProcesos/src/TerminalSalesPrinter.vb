@@ -179,15 +179,15 @@ Partial Public Class SalesReports3
                     ' Orden numbers report rows in the order they are created and runs on across
                     ' all sections, so it is never reset.
                     Orden += 1
-                    Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                    Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                 End If
                 If APer <> 0 Then
                     Orden += 1
-                    Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                    Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                 End If
                 If AVen <> 0 Then
                     Orden += 1
-                    Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                    Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                 End If
                 ' The six totals are shared by every PLU and every section. They must be cleared
                 ' after each PLU, or one product's figures carry into the next.
@@ -350,7 +350,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AInv, ImInv, VPlus(x), 3, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(2894), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(x), 3, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -368,7 +368,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), APer, ImPer, VPlus(x), 2, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(1275), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(x), 2, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -386,7 +386,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AVen, ImVen, VPlus(x), 1, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(12150), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(x), 1, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -458,7 +458,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -476,7 +476,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -494,7 +494,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -565,7 +565,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -583,7 +583,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -601,7 +601,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -671,7 +671,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -689,7 +689,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -707,7 +707,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -777,7 +777,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -795,7 +795,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -813,7 +813,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -883,7 +883,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -901,7 +901,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -919,7 +919,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, SqlHelper.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0

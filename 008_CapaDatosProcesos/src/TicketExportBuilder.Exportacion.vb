@@ -45,9 +45,9 @@ Partial Public Class TicketExportBuilder
 		' The terminal range is inclusive at both ends, e.g. Term_ini 1 and Term_fin 3 selects
 		' terminals 1, 2 and 3.
 		Dim WhereCab As String = String.Format("Documentos_Cabecera.Terminal>= {0} AND Documentos_Cabecera.Terminal <= {1} AND {2}", cp.Term_ini, cp.Term_fin,
-										 SqlHelper.FechaEntre("Documentos_Cabecera.Fecha", Desde, Hasta))
+										 zSQL.FechaEntre("Documentos_Cabecera.Fecha", Desde, Hasta))
 		Dim WhereLin As String = String.Format("Documentos_Lineas.Terminal>= {0} AND Documentos_Lineas.Terminal <= {1} AND {2}", cp.Term_ini, cp.Term_fin,
-										 SqlHelper.FechaEntre("Documentos_Lineas.Fecha", Desde, Hasta))
+										 zSQL.FechaEntre("Documentos_Lineas.Fecha", Desde, Hasta))
 
 
 		' The line filter can test a Documentos_Cabecera column because FROMlineas joins the

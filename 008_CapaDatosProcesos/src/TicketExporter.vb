@@ -83,8 +83,8 @@ Partial Public Class TicketExporter
             ticket.Supplier = supplier
             Dim hasAdjustments As Boolean = header.Recargo_Importe <> 0 Or header.Dto_Importe <> 0
             ' Picks this header's lines from the lines already loaded. Serie goes through
-            ' SqlHelper.Cadena and Numero is wrapped in quotes.
-            Dim lineFilter As String = String.Format("Serie = {0} AND Numero = '{1}'", SqlHelper.Cadena(header.Serie), header.Numero)
+            ' zSQL.Cadena and Numero is wrapped in quotes.
+            Dim lineFilter As String = String.Format("Serie = {0} AND Numero = '{1}'", zSQL.Cadena(header.Serie), header.Numero)
             Dim taxIncluded As Boolean = header.IVA_Incluido
             Dim ticketLines As New List(Of TicketLine)
             For Each line As Documentos_LineasRow In documents.Documentos_Lineas.Select(lineFilter)

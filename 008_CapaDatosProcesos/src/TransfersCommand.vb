@@ -231,7 +231,7 @@ Public Class TransfersCommand
 
 
         'if the DateTransfer field is not a date contained within the range between the minimum and maximum SQL server date, send an error message.
-        If pInputParam.DateTransfer < SqlHelper.FechaMinima OrElse pInputParam.DateTransfer > SqlHelper.FechaMaxima Then
+        If pInputParam.DateTransfer < CapaUtil.zSQL.FechaMinima OrElse pInputParam.DateTransfer > CapaUtil.zSQL.FechaMaxima Then
             ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201712, Traducs.Traducs.Traduc(16264))
             Exit Sub
         End If

@@ -173,7 +173,7 @@ Partial Public Class SalesReports3
 
                 ' Reads the loaded rows for one date on the same date field the filter used,
                 ' sorted by Serie so each series forms a contiguous run.
-                For Each Fila In DsTrabajo.Select(CampoRef & " = " & CapaUtil.SqlHelper.FechaMem(VectorFechas(i)), "Serie")
+                For Each Fila In DsTrabajo.Select(CampoRef & " = " & CapaUtil.zSQL.FechaMem(VectorFechas(i)), "Serie")
                     TotalDocumento = TotalDocumento + Fila.Total_Documento
                     ' A change of Serie closes the group for the previous series. The day's rows
                     ' come sorted by Serie, so each series is flushed once per day. The first row
@@ -453,9 +453,9 @@ Partial Public Class SalesReports3
 
             For i As Integer = 0 To 99
                 If VectorHayImporte(i) Then
-                    ' Summary rows belong to no single day, so CapaUtil.SqlHelper.FechaMinima
+                    ' Summary rows belong to no single day, so CapaUtil.zSQL.FechaMinima
                     ' fills the date.
-                    TablaIva.ResumenIvaInf(i, CapaUtil.SqlHelper.FechaMinima, VectorIvas(i), VectorBases(i), VectorCuotas(i), 0, 0, 0, " ", " ", " ", NumeroTerminalIva)
+                    TablaIva.ResumenIvaInf(i, CapaUtil.zSQL.FechaMinima, VectorIvas(i), VectorBases(i), VectorCuotas(i), 0, 0, 0, " ", " ", " ", NumeroTerminalIva)
                 End If
             Next
 

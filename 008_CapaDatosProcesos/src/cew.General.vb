@@ -561,7 +561,7 @@ Partial Public Class ArticleImporter
 
             Art.Art.Articulo_Inactivo = False
 
-            Art.Art.FechaUltimaModificacion = SqlHelper.FechaMinima()
+            Art.Art.FechaUltimaModificacion = zSQL.FechaMinima()
 
             ' Linea also counts rows rejected for errors, so the numbers of the lines kept can
             ' skip values. Numero is always 1.
@@ -582,7 +582,7 @@ Partial Public Class ArticleImporter
                 drPreP.Uds_Regaladas = DrFatsLinPre.CampoDecimal(6)
                 drPreP.Intervalo_Uds_Regaladas = DrFatsLinPre.CampoDecimal(7)
                 drPreP.Fecha_Inicial = DrFatsLinPre.CampoFecha(8)
-                drPreP.Fecha_Final = DrFatsLinPre.CampoFecha(9, SqlHelper.FechaMaxima)
+                drPreP.Fecha_Final = DrFatsLinPre.CampoFecha(9, zSQL.FechaMaxima)
                 If drPreP.HasErrors Then
                     TextoRichEdit("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
                 Else
@@ -958,8 +958,8 @@ Partial Public Class ArticleImporter
             Art.Art.PLU_Descontar_Proporcion_9 = 0
             Art.Art.Activar_Coste_Manual_En_Ventas = False
             Art.Art.Coste_Manual = 0
-            Art.Art.Fecha_Inicial_Oferta = SqlHelper.FechaMinima
-            Art.Art.Fecha_Final_Oferta = SqlHelper.FechaMinima
+            Art.Art.Fecha_Inicial_Oferta = zSQL.FechaMinima
+            Art.Art.Fecha_Final_Oferta = zSQL.FechaMinima
             Art.Art.Tipo_Oferta_Activa = 0
             Art.Art.Oferta1_Precio = 0
             Art.Art.Oferta1_Dto = 0
@@ -1004,7 +1004,7 @@ Partial Public Class ArticleImporter
 
             Art.Art.Descripcion_Combinado = DrFats.CampoString(42)
 
-            Art.Art.UltimaFechaUPC = SqlHelper.FechaMinima
+            Art.Art.UltimaFechaUPC = zSQL.FechaMinima
             Art.Art.Codigo_Maxipantalla_Asoc_Combinado = DrFats.CampoCodigo(132)
 
             Art.Art.SDO_Por_Cada_Unidad = 0
@@ -1653,7 +1653,7 @@ Partial Public Class ArticleImporter
 
             Art.Art.Articulo_Inactivo = False
 
-            Art.Art.FechaUltimaModificacion = SqlHelper.FechaMinima
+            Art.Art.FechaUltimaModificacion = zSQL.FechaMinima
 
             Filas = 0
             'Insertamos los Precios Pactados
@@ -1672,7 +1672,7 @@ Partial Public Class ArticleImporter
                 drPreP.Uds_Regaladas = DrFatsLinPre.CampoDecimal(6)
                 drPreP.Intervalo_Uds_Regaladas = DrFatsLinPre.CampoDecimal(7)
                 drPreP.Fecha_Inicial = DrFatsLinPre.CampoFecha(8)
-                drPreP.Fecha_Final = DrFatsLinPre.CampoFecha(9, SqlHelper.FechaMaxima)
+                drPreP.Fecha_Final = DrFatsLinPre.CampoFecha(9, zSQL.FechaMaxima)
                 If drPreP.HasErrors Then
                     TextoRichEdit("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
                 Else
@@ -2000,8 +2000,8 @@ Partial Public Class ArticleImporter
             Art.Art.PLU_Descontar_Proporcion_9 = 0
             Art.Art.Activar_Coste_Manual_En_Ventas = False
             Art.Art.Coste_Manual = 0
-            Art.Art.Fecha_Inicial_Oferta = SqlHelper.FechaMinima
-            Art.Art.Fecha_Final_Oferta = SqlHelper.FechaMinima
+            Art.Art.Fecha_Inicial_Oferta = zSQL.FechaMinima
+            Art.Art.Fecha_Final_Oferta = zSQL.FechaMinima
             Art.Art.Tipo_Oferta_Activa = 0
             Art.Art.Oferta1_Precio = 0
             Art.Art.Oferta1_Dto = 0
@@ -2046,7 +2046,7 @@ Partial Public Class ArticleImporter
 
             Art.Art.Descripcion_Combinado = DrFats.CampoString(42)
 
-            ' This pass stamps the current time; the first pass uses SqlHelper.FechaMinima.
+            ' This pass stamps the current time; the first pass uses zSQL.FechaMinima.
             Art.Art.UltimaFechaUPC = Date.Now
             Art.Art.Codigo_Maxipantalla_Asoc_Combinado = DrFats.CampoCodigo(132)
 

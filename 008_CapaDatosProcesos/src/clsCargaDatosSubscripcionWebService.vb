@@ -64,7 +64,7 @@ Public Class DataStore
 
     Private localFile As String
     Private remoteFile As String
-    Private records As List(Of fdr)
+    Private records As List(Of Object)
 
     Private modules As List(Of DataStore.SubscripcionDeModulo)
     Private currentCode As String

@@ -265,7 +265,7 @@ Inherits ParameterListing
                     ' nReg counts only new rows, so the ids run 1, 2, 3… with no gaps, whatever
                     ' the number of merged rows.
                     nReg = nReg + 1
-                    azes.axgx(nReg, SqlHelper.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
+                    azes.axgx(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
                               0, 0, 0, 0, 0, 0, 0, 0, 0, wDescripcion, "", "", "", "", "", "", "", "", "")
                 End If
             End If
@@ -726,7 +726,7 @@ Inherits ParameterListing
                     CliVoz(0).Numerico2 = wUnidades
                 Else
                     nReg = nReg + 1
-                    azet.axgx(nReg, SqlHelper.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
+                    azet.axgx(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
                               0, 0, 0, 0, 0, 0, 0, 0, 0, wDescripcion, "", "", "", "", "", "", "", "", "")
                 End If
             End If

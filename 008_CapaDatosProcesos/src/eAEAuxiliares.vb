@@ -473,7 +473,7 @@ Public Class ClientFollowupListing
         For i = 0 To j
             If TotalPeriodo(i) >= Cant Then
                 DtCabecera.AddGeneral1Row(CDec(i), _
-                                            SqlHelper.FechaMinima, _
+                                            zSQL.FechaMinima, _
                                             imp(i), _
                                             TotalPeriodo(i), _
                                             Total1(i), _

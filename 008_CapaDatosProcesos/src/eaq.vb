@@ -206,7 +206,7 @@ Public Class ArticleSalesReport2
 
             ' Gives each report row a sequential id starting at 0.
             conta = conta + 1
-            tI.AddGeneral1Row(conta, SqlHelper.FechaMinima, arrPlu(pos), unid_art, tot_art, arrFam(pos), arrSubFam(pos), arrTipo(pos), arrMarca(pos), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
+            tI.AddGeneral1Row(conta, zSQL.FechaMinima, arrPlu(pos), unid_art, tot_art, arrFam(pos), arrSubFam(pos), arrTipo(pos), arrMarca(pos), Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing,
                     Nothing, Nothing, Nothing, arrDesc(pos), arrDescFam(pos), arrDescSubFam(pos), arrDescTipo(pos), arrDescMarca(pos), "", "", "", "",
                     Nothing, Nothing, Nothing, Nothing, Nothing)
             ' Reset before the next article so totals do not carry over. Nothing sets a Decimal to
