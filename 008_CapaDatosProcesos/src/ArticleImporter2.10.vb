@@ -149,7 +149,7 @@ Partial Public Class ArticleImporter2
                     If Rapport Then
                         EventLogger.AddEntry(String.Format(Traduc(21793), n + 1, Lineas(n)))
                     End If
-                ElseIf zDecimales.TryParseBdp(Campos(0), Codigo_Calle) = False Then
+                ElseIf zDecimales.TryParseRenverel(Campos(0), Codigo_Calle) = False Then
                     If Rapport Then
                         EventLogger.AddEntry(String.Format(Traduc(21794), n + 1, Lineas(n)))
                     End If
@@ -166,7 +166,7 @@ Partial Public Class ArticleImporter2
                     If Rapport Then
                         EventLogger.AddEntry(String.Format(Traduc(21793), n + 1, Lineas(n)))
                     End If
-                ElseIf zDecimales.TryParseBdp(Campos(1), Codigo_Alta_Comanda) = False Then
+                ElseIf zDecimales.TryParseRenverel(Campos(1), Codigo_Alta_Comanda) = False Then
                     If Rapport Then
                         EventLogger.AddEntry(String.Format(Traduc(21797), n + 1, Lineas(n)))
                     End If

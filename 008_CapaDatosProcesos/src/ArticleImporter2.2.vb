@@ -61,7 +61,7 @@ Partial Public Class ArticleImporter2
             End If
             BwdL(1) = BwdL(1).ToUpper
             Dim nCodProveedor As Decimal
-            If CapaUtil.zDecimales.TryParseBdp(BwdL(2), nCodProveedor) = False Then
+            If CapaUtil.zDecimales.TryParseRenverel(BwdL(2), nCodProveedor) = False Then
                 If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7674), i + 1, lines(i)))
                 Continue For
             End If
@@ -76,7 +76,7 @@ Partial Public Class ArticleImporter2
                 Continue For
             End If
             Dim nUnidades As Decimal
-            If CapaUtil.zDecimales.TryParseBdp(BwdL(3), nUnidades) = False Then
+            If CapaUtil.zDecimales.TryParseRenverel(BwdL(3), nUnidades) = False Then
                 If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7681), i + 1, lines(i)))
                 Continue For
             End If
@@ -100,7 +100,7 @@ Partial Public Class ArticleImporter2
             If Not (nCodProveedor > 0 And BwdL(4) = "1") Then
                 If CapaUtil.zRutinas.IsNumericoPuro(BwdL(1)) = True AndAlso BwdL(1).Length <= 13 Then
                     Dim nCodAlt As Decimal
-                    CapaUtil.zDecimales.TryParseBdp(BwdL(1), nCodAlt)
+                    CapaUtil.zDecimales.TryParseRenverel(BwdL(1), nCodAlt)
                     If oBkiArt.Leer(nCodAlt) = True Then
                         If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7687), i + 1, lines(i)))
                         Continue For
@@ -126,7 +126,7 @@ Partial Public Class ArticleImporter2
             End If
             Dim CodArt As Decimal
             ' Always parses, because the code was checked to be 1 to 13 digits.
-            CapaUtil.zDecimales.TryParseBdp(BwdL(0), CodArt)
+            CapaUtil.zDecimales.TryParseRenverel(BwdL(0), CodArt)
             If oBkiAlter.Leer(CodArt) = True Then
                 Dim NuevAlter As DsArticulos.Articulos_AlternativosRow
                 NuevAlter = oBkiAlter.Lin(5).NewRow

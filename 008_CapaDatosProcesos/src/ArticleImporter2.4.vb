@@ -148,7 +148,7 @@ Partial Public Class ArticleImporter2
                 Continue While
             End If
 
-            If Not zDecimales.TryParseBdp(FRDF(0), FRC) Then
+            If Not zDecimales.TryParseRenverel(FRDF(0), FRC) Then
                 If Rapport Then
                     EventLogger.AddLine(String.Format(Traduc(20088), LI + 1, DosFilas(LI)))
                 End If
@@ -238,7 +238,7 @@ Partial Public Class ArticleImporter2
                 End If
             End If
 
-            If Not zDecimales.TryParseBdp(FRDF(11), IncrementoPrecios) Then
+            If Not zDecimales.TryParseRenverel(FRDF(11), IncrementoPrecios) Then
                 If Rapport Then
                     EventLogger.AddLine(String.Format(Traduc(7804), LI + 1, DosFilas(LI)))
                 End If
@@ -275,7 +275,7 @@ Partial Public Class ArticleImporter2
                 Continue While
             End If
 
-            If Not zDecimales.TryParseBdp(FRDF(12), IncrementoRecargo) Then
+            If Not zDecimales.TryParseRenverel(FRDF(12), IncrementoRecargo) Then
                 If Rapport Then
                     EventLogger.AddLine(String.Format(Traduc(7811), LI + 1, DosFilas(LI)))
                 End If
@@ -312,7 +312,7 @@ Partial Public Class ArticleImporter2
                 Continue While
             End If
 
-            If Not zDecimales.TryParseBdp(FRDF(13), IncrementoRecargo) Then
+            If Not zDecimales.TryParseRenverel(FRDF(13), IncrementoRecargo) Then
                 If Rapport Then
                     EventLogger.AddLine(String.Format(Traduc(7815), LI + 1, DosFilas(LI)))
                 End If
@@ -347,7 +347,7 @@ Partial Public Class ArticleImporter2
                 Continue While
             End If
 
-            If Not zDecimales.TryParseBdp(FRDF(14), IncrementoRecargo) Then
+            If Not zDecimales.TryParseRenverel(FRDF(14), IncrementoRecargo) Then
                 If Rapport Then
                     EventLogger.AddLine(String.Format(Traduc(7819), LI + 1, DosFilas(LI)))
                 End If
@@ -382,7 +382,7 @@ Partial Public Class ArticleImporter2
                 Continue While
             End If
 
-            If Not zDecimales.TryParseBdp(FRDF(15), IncrementoRecargo) Then
+            If Not zDecimales.TryParseRenverel(FRDF(15), IncrementoRecargo) Then
                 If Rapport Then
                     EventLogger.AddLine(String.Format(Traduc(7824), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
                 End If
@@ -417,7 +417,7 @@ Partial Public Class ArticleImporter2
                 Continue While
             End If
 
-            If Not zDecimales.TryParseBdp(FRDF(16), IncrementoRecargo) Then
+            If Not zDecimales.TryParseRenverel(FRDF(16), IncrementoRecargo) Then
                 If Rapport Then
                     EventLogger.AddLine(String.Format(Traduc(7829), LI + 1, DosFilas(LI)))
                 End If
@@ -454,7 +454,7 @@ Partial Public Class ArticleImporter2
                     Continue While
                 End If
 
-                If Not zDecimales.TryParseBdp(FRDF(17), IncrementoRecargo) Then
+                If Not zDecimales.TryParseRenverel(FRDF(17), IncrementoRecargo) Then
                     If Rapport Then
                         EventLogger.AddLine(String.Format(Traduc(21882), LI + 1, DosFilas(LI)))
                     End If
@@ -465,10 +465,10 @@ Partial Public Class ArticleImporter2
                 End If
             End If
 
-            ' Optional credit limit. It is not checked for digits, so TryParseBdp decides what is
+            ' Optional credit limit. It is not checked for digits, so TryParseRenverel decides what is
             ' accepted. It is rounded to 2 decimals and must fall between 0 and 999,999,999.99.
             If FRDF.GetUpperBound(0) > 17 Then
-                If Not zDecimales.TryParseBdp(FRDF(18), ValorTemp) Then
+                If Not zDecimales.TryParseRenverel(FRDF(18), ValorTemp) Then
                     If Rapport Then
                         EventLogger.AddLine(String.Format(Traduc(21883), LI + 1, DosFilas(LI)))
                     End If

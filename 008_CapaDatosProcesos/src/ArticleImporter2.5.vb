@@ -102,7 +102,7 @@ Partial Public Class ArticleImporter2
                     Continue For
                 Else
                     Dim codigo As Decimal
-                    If Not zDecimales.TryParseBdp(campos(0), codigo) Then
+                    If Not zDecimales.TryParseRenverel(campos(0), codigo) Then
                         If rapport Then
                             EventLogger.AddLine(String.Format(Traduc(20092), i + 1, lineas(i)))
                         End If
@@ -175,7 +175,7 @@ Partial Public Class ArticleImporter2
                     End If
                 End If
                 Dim dto As Decimal
-                If Not zDecimales.TryParseBdp(campos(10), dto) Then
+                If Not zDecimales.TryParseRenverel(campos(10), dto) Then
                     If rapport Then
                         EventLogger.AddLine(String.Format(Traduc(7878), i + 1, lineas(i)))
                     End If
@@ -194,7 +194,7 @@ Partial Public Class ArticleImporter2
                     End If
                 End If
                 Dim fp As Decimal
-                If Not zDecimales.TryParseBdp(campos(11), fp) Then
+                If Not zDecimales.TryParseRenverel(campos(11), fp) Then
                     If rapport Then
                         EventLogger.AddLine(String.Format(Traduc(7880), i + 1, lineas(i)))
                     End If

@@ -153,7 +153,7 @@ Partial Public Class ArticleImporter2
 
                     End If
 
-                    If Not TryParseBdp(y(0), dz) Then
+                    If Not TryParseRenverel(y(0), dz) Then
 
                         If d Then
                             EventLogger.AddLine(String.Format(Traduc(20090), z + 1, x(z)))
@@ -207,7 +207,7 @@ Partial Public Class ArticleImporter2
 
                     ' The street code gets no range check, so 0 is accepted. Its parse failure
                     ' reuses message 7931.
-                    If Not TryParseBdp(y(2), dp) Then
+                    If Not TryParseRenverel(y(2), dp) Then
 
                         If d Then
                             EventLogger.AddLine(String.Format(Traduc(7931), z + 1, x(z)))
@@ -754,7 +754,7 @@ Partial Public Class ArticleImporter2
                     End If
 
                     ' y(2) 
-                    If Not TryParseBdp(y(2), s) Then
+                    If Not TryParseRenverel(y(2), s) Then
 
                         If d Then
                             EventLogger.AddLine(String.Format(Traduc(7971), z + 1, x(z)))

@@ -268,7 +268,7 @@ Partial Public Class ArticleImporter2
                                 If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14630), reg + 1, LineasArchivo(reg)))
                             End If
                             'Comprobamos que es un decimal correcto.
-                            If Not zDecimales.TryParseBdp(Datos(3), idFamilia) Then
+                            If Not zDecimales.TryParseRenverel(Datos(3), idFamilia) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14631), reg + 1, LineasArchivo(reg)))
                                 End If
@@ -285,7 +285,7 @@ Partial Public Class ArticleImporter2
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(4), idSubFamilia) Then
+                            If Not zDecimales.TryParseRenverel(Datos(4), idSubFamilia) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14633), reg + 1, LineasArchivo(reg)))
                                 End If
@@ -302,7 +302,7 @@ Partial Public Class ArticleImporter2
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(5), UPC) Then
+                            If Not zDecimales.TryParseRenverel(Datos(5), UPC) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14636), reg + 1, LineasArchivo(reg)))
                                 End If
@@ -314,7 +314,7 @@ Partial Public Class ArticleImporter2
                             ' Tax percentages must lie in 0 to 100. They are rounded to two
                             ' decimals with halves away from zero, so 21.005 becomes 21.01. The
                             ' rounded value is then matched exactly against the stored rates.
-                            If Not zDecimales.TryParseBdp(Datos(6), IVAC) Then
+                            If Not zDecimales.TryParseRenverel(Datos(6), IVAC) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14637), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 End If
@@ -336,7 +336,7 @@ Partial Public Class ArticleImporter2
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(8), idDepartamento) Then
+                            If Not zDecimales.TryParseRenverel(Datos(8), idDepartamento) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14640), reg + 1, LineasArchivo(reg)))
                                 End If
@@ -353,35 +353,35 @@ Partial Public Class ArticleImporter2
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(9), PVP1) Then
+                            If Not zDecimales.TryParseRenverel(Datos(9), PVP1) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14643), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(10), PVP2) Then
+                            If Not zDecimales.TryParseRenverel(Datos(10), PVP2) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14644), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(11), PVP3) Then
+                            If Not zDecimales.TryParseRenverel(Datos(11), PVP3) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14645), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(12), PVP4) Then
+                            If Not zDecimales.TryParseRenverel(Datos(12), PVP4) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14646), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(13), PVP5) Then
+                            If Not zDecimales.TryParseRenverel(Datos(13), PVP5) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14647), reg + 1, LineasArchivo(reg)))
                                 End If
@@ -392,7 +392,7 @@ Partial Public Class ArticleImporter2
                                 ' fifth price refuses the line with none of them formatted.
                                 PVP1 = FPrecio(PVP1) : PVP2 = FPrecio(PVP2) : PVP3 = FPrecio(PVP3) : PVP4 = FPrecio(PVP4) : PVP5 = FPrecio(PVP5)
                             End If
-                            If Not zDecimales.TryParseBdp(Datos(14), IVAV) Then
+                            If Not zDecimales.TryParseRenverel(Datos(14), IVAV) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14648), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 End If
@@ -452,7 +452,7 @@ Partial Public Class ArticleImporter2
                             End If
                             ' The supplier must be a whole number from 0 to 999999999. A value of
                             ' 0 means no supplier and skips the supplier lookup below.
-                            If Not zDecimales.TryParseBdp(Datos(24), idProveedor) Then
+                            If Not zDecimales.TryParseRenverel(Datos(24), idProveedor) Then
                                 If qUIER Then
                                     EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14659), reg + 1, LineasArchivo(reg)))
                                 End If
@@ -573,7 +573,7 @@ Partial Public Class ArticleImporter2
                                 Continue For
                             Else
                                 If Datos(40) = "0" Then EsArticuloTyC = False Else EsArticuloTyC = True
-                                zDecimales.TryParseBdp(Datos(40), NumDefTyC)
+                                zDecimales.TryParseRenverel(Datos(40), NumDefTyC)
                                 If EsArticuloTyC Then
                                     ' With AllowTyCOverwrite off, a variant header is accepted
                                     ' only for an article that is not yet in the catalogue. With
@@ -1326,51 +1326,51 @@ Partial Public Class ArticleImporter2
                                     ' field that fails refuses only this L line; the header and
                                     ' its other variants are kept, because ErrorEnCabeceraxx is
                                     ' left untouched.
-                                    If Not zDecimales.TryParseBdp(Datos(4), PVP1L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(4), PVP1L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14643), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(5), PVP2L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(5), PVP2L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14644), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(6), PVP3L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(6), PVP3L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14645), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(7), PVP4L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(7), PVP4L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14646), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(8), PVP5L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(8), PVP5L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14647), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     Else
                                         PVP1L = FPrecio(PVP1L) : PVP2L = FPrecio(PVP2L) : PVP3L = FPrecio(PVP3L) : PVP4L = FPrecio(PVP4L) : PVP5L = FPrecio(PVP5L)
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(9), PReb1L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(9), PReb1L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14715), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(11), PReb2L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(11), PReb2L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14716), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(13), PReb3L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(13), PReb3L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14717), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     Else
                                         PReb1L = FPrecio(PReb1L) : PReb2L = FPrecio(PReb2L) : PReb3L = FPrecio(PReb3L)
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(10), DtoReb1L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(10), DtoReb1L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14718), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(12), DtoReb2L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(12), DtoReb2L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14719), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
-                                    If Not zDecimales.TryParseBdp(Datos(14), DtoReb3L) Then
+                                    If Not zDecimales.TryParseRenverel(Datos(14), DtoReb3L) Then
                                         If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14720), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     ElseIf DtoReb1L < Decimal.Zero Or DtoReb1L >= 100 Then

@@ -215,7 +215,7 @@ Partial Public Class ArticleImporter2
                 End If
 
                 Dim cantidad As Decimal
-                If Not zDecimales.TryParseBdp(v(3), cantidad) Then
+                If Not zDecimales.TryParseRenverel(v(3), cantidad) Then
                     If d Then
                         EventLogger.WriteEntry(String.Format(Traduc(14785), x + 1, t(x)))
                     End If
@@ -225,7 +225,7 @@ Partial Public Class ArticleImporter2
                 cant = CDec(zDecimales.bDec(cantidad, 0))
 
                 Dim precio_unitario As Decimal
-                If Not zDecimales.TryParseBdp(v(4), precio_unitario) Then
+                If Not zDecimales.TryParseRenverel(v(4), precio_unitario) Then
                     If d Then
                         EventLogger.WriteEntry(String.Format(Traduc(14786), x + 1, t(x)))
                     End If
@@ -406,7 +406,7 @@ Partial Public Class ArticleImporter2
                     End If
 
                     Dim cantidad2 As Decimal
-                    If Not zDecimales.TryParseBdp(v(4), cantidad2) Then
+                    If Not zDecimales.TryParseRenverel(v(4), cantidad2) Then
                         If d Then
                             EventLogger.WriteEntry(String.Format(Traduc(14785), x + 1, t(x)))
                         End If
@@ -582,7 +582,7 @@ Partial Public Class ArticleImporter2
                 Continue For
             End If
 
-            If Not zDecimales.TryParseBdp(v(0), cod) Then
+            If Not zDecimales.TryParseRenverel(v(0), cod) Then
                 If d Then
                     EventLogger.WriteEntry(String.Format(Traduc(20249), x + 1, t(x)))
                 End If
@@ -606,7 +606,7 @@ Partial Public Class ArticleImporter2
                 Continue For
             End If
 
-            If Not zDecimales.TryParseBdp(v(1), cod_almacen) Then
+            If Not zDecimales.TryParseRenverel(v(1), cod_almacen) Then
                 If d Then
                     EventLogger.WriteEntry(String.Format(Traduc(20252), x + 1, t(x)))
                 End If
@@ -627,7 +627,7 @@ Partial Public Class ArticleImporter2
                 Continue For
             End If
 
-            If Not zDecimales.TryParseBdp(v(3), def_min) Then
+            If Not zDecimales.TryParseRenverel(v(3), def_min) Then
                 If d Then
                     EventLogger.WriteEntry(String.Format(Traduc(20255), x + 1, t(x)))
                 End If
@@ -644,7 +644,7 @@ Partial Public Class ArticleImporter2
             def_min = zDecimales.FUdsAlmacen(def_min)
 
 
-            If Not zDecimales.TryParseBdp(v(4), def_max) Then
+            If Not zDecimales.TryParseRenverel(v(4), def_max) Then
                 If d Then
                     EventLogger.WriteEntry(String.Format(Traduc(20257), x + 1, t(x)))
                 End If

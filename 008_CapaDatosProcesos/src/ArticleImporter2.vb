@@ -172,7 +172,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         Dim codigoNum As Decimal
-                        If Not zDecimales.TryParseBdp(campos(0), codigoNum) Then
+                        If Not zDecimales.TryParseRenverel(campos(0), codigoNum) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(20086), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -193,13 +193,13 @@ Partial Public Class ArticleImporter2
                         End If
 
 
-                        If Not zDecimales.TryParseBdp(campos(2), upc) Then
+                        If Not zDecimales.TryParseRenverel(campos(2), upc) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7570), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         upc = zDecimales.FPrecioAlmacen(upc)
 
-                        If Not zDecimales.TryParseBdp(campos(3), codDepartamento) Then
+                        If Not zDecimales.TryParseRenverel(campos(3), codDepartamento) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7572), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -216,7 +216,7 @@ Partial Public Class ArticleImporter2
                             Continue For
                         End If
                         Dim pvp1 As Decimal
-                        If Not zDecimales.TryParseBdp(campos(4), pvp1) Then
+                        If Not zDecimales.TryParseRenverel(campos(4), pvp1) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7579), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -224,7 +224,7 @@ Partial Public Class ArticleImporter2
                         pvp1 = zDecimales.FPrecio(pvp1)
 
                         Dim porcIvaVenta As Decimal
-                        If Not zDecimales.TryParseBdp(campos(5), porcIvaVenta) Then
+                        If Not zDecimales.TryParseRenverel(campos(5), porcIvaVenta) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7581), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
@@ -488,7 +488,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         Dim codigoNum As Decimal
-                        If Not zDecimales.TryParseBdp(campos(0), codigoNum) Then
+                        If Not zDecimales.TryParseRenverel(campos(0), codigoNum) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(20086), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -504,7 +504,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         Dim codFamilia As Decimal
-                        If Not zDecimales.TryParseBdp(campos(2), codFamilia) Then
+                        If Not zDecimales.TryParseRenverel(campos(2), codFamilia) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7602), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -522,7 +522,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         Dim codSubfamilia As Decimal
-                        If Not zDecimales.TryParseBdp(campos(3), codSubfamilia) Then
+                        If Not zDecimales.TryParseRenverel(campos(3), codSubfamilia) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7616), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -538,7 +538,7 @@ Partial Public Class ArticleImporter2
                             Continue For
                         End If
 
-                        If Not zDecimales.TryParseBdp(campos(4), upc) Then
+                        If Not zDecimales.TryParseRenverel(campos(4), upc) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7570), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -546,7 +546,7 @@ Partial Public Class ArticleImporter2
 
 
                         Dim porcIvaCompra As Decimal
-                        If Not zDecimales.TryParseBdp(campos(5), porcIvaCompra) Then
+                        If Not zDecimales.TryParseRenverel(campos(5), porcIvaCompra) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7620), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
@@ -564,7 +564,7 @@ Partial Public Class ArticleImporter2
                         End If
 
 
-                        If Not zDecimales.TryParseBdp(campos(8), codDepartamento) Then
+                        If Not zDecimales.TryParseRenverel(campos(8), codDepartamento) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7572), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -582,27 +582,27 @@ Partial Public Class ArticleImporter2
 
 
                         Dim pvp1 As Decimal
-                        If Not zDecimales.TryParseBdp(campos(9), pvp1) Then
+                        If Not zDecimales.TryParseRenverel(campos(9), pvp1) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7579), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp2 As Decimal
-                        If Not zDecimales.TryParseBdp(campos(10), pvp2) Then
+                        If Not zDecimales.TryParseRenverel(campos(10), pvp2) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7623), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp3 As Decimal
-                        If Not zDecimales.TryParseBdp(campos(11), pvp3) Then
+                        If Not zDecimales.TryParseRenverel(campos(11), pvp3) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7624), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp4 As Decimal
-                        If Not zDecimales.TryParseBdp(campos(12), pvp4) Then
+                        If Not zDecimales.TryParseRenverel(campos(12), pvp4) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7625), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp5 As Decimal
-                        If Not zDecimales.TryParseBdp(campos(13), pvp5) Then
+                        If Not zDecimales.TryParseRenverel(campos(13), pvp5) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7626), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -614,7 +614,7 @@ Partial Public Class ArticleImporter2
                         pvp5 = zDecimales.FPrecio(pvp5)
 
                         Dim porcIvaVenta As Decimal
-                        If Not zDecimales.TryParseBdp(campos(14), porcIvaVenta) Then
+                        If Not zDecimales.TryParseRenverel(campos(14), porcIvaVenta) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7581), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
@@ -673,7 +673,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         Dim proporcion As Decimal
-                        If Not zDecimales.TryParseBdp(campos(24), proporcion) Then
+                        If Not zDecimales.TryParseRenverel(campos(24), proporcion) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7640), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
@@ -686,7 +686,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         Dim codProveedor As Decimal
-                        If Not zDecimales.TryParseBdp(campos(26), codProveedor) Then
+                        If Not zDecimales.TryParseRenverel(campos(26), codProveedor) Then
                             If rapport Then EventLogger.WriteLine(String.Format(Traduc(7642), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If

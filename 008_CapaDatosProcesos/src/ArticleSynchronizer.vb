@@ -1393,7 +1393,7 @@ Partial Public Class ArticleSynchronizer
                itm.AlternativePLUCode.Length <= 13 Then
                 ' A numeric code of up to 13 characters is checked against the article codes,
                 ' except for type 1 with a positive supplier.
-                zDecimales.TryParseBdp(itm.AlternativePLUCode, decCodigo_Alternativo)
+                zDecimales.TryParseRenverel(itm.AlternativePLUCode, decCodigo_Alternativo)
                 If clsTbla.Leer(decCodigo_Alternativo) Then
                     msg &= $"EN LA FILA {line}, EL CÓDIGO ALTERNATIVO ES NUMÉRICO, EL CÓDIGO DE PROVEEDOR NO ES EL UNIVERSAL, EL ARTÍCULO ES DE VENTA O COMPRA-VENTA Y COINCIDE CON OTRO CÓDIGO PRINCIPAL" & ControlChars.NewLine & ControlChars.NewLine
                     Continue For

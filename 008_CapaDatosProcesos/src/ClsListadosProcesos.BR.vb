@@ -38,16 +38,16 @@ Partial Public Class SalesReports3
 
             ' Imprime cabecera datos empresa
             If CStr(MyBase.Parametro("ParamNombreEmp")) <> "" Then
-                Cadena = zFormatStr.sString(CStr(MyBase.Parametro("ParamNombreEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(MyBase.Parametro("ParamNombreEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 ClsImp.EscribirTexto(Cadena)
 
-                Cadena = zFormatStr.sString(CStr(MyBase.Parametro("ParamDireccionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(MyBase.Parametro("ParamDireccionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 ClsImp.EscribirTexto(Cadena)
 
-                Cadena = zFormatStr.sString(CStr(MyBase.Parametro("ParamPoblacionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(MyBase.Parametro("ParamPoblacionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 ClsImp.EscribirTexto(Cadena)
 
-                Cadena = zFormatStr.sString(CStr(MyBase.Parametro("ParamNifEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(MyBase.Parametro("ParamNifEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 ClsImp.EscribirTexto(Cadena)
 
                 ClsImp.EscribirTexto(" ")
@@ -307,7 +307,7 @@ Partial Public Class SalesReports3
                 ClsImp.EscribirTexto(Traducs.Traducs.Traduc(3777) & "     " & Cadena & " " & Cadena1 & " " & Cadena2)
                 ClsImp.EscribirTexto(VarTrabajo.Ralla)
 
-                ClsImp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6118) & aayk, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado))
+                ClsImp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6118) & aayk, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 ClsImp.EscribirTexto(" ")
                 ClsImp.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(12974) & " " & aayk & "     TOTAL")
 
@@ -328,8 +328,8 @@ Partial Public Class SalesReports3
 
             ' Pié del informe: total general de todos los terminales
             If NumTerminales > 0 Then
-                ClsImp.EscribirTexto(zFormatStr.sString("TOTAL GENERAL", VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado))
-                ClsImp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6118) & aayk, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado))
+                ClsImp.EscribirTexto(zFormatStr.sString("TOTAL GENERAL", VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
+                ClsImp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6118) & aayk, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 ClsImp.EscribirTexto(" ")
                 ClsImp.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & aayk & "     TOTAL")
 
@@ -348,7 +348,7 @@ Partial Public Class SalesReports3
             End If
 
             ' This closing line always prints, even when there are no terminals.
-            Cadena = zFormatStr.sString(Traducs.Traducs.Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+            Cadena = zFormatStr.sString(Traducs.Traducs.Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             ClsImp.EscribirTexto(Cadena)
         End Sub
 

@@ -24,13 +24,13 @@ Partial Public Class SalesReports3
             ' The whole company block depends only on the name. Address, town and tax id are
             ' printed even when they are empty.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                line = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), work.Ancho, zFormatStr.TipoAlineado.Centrado)
+                line = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), work.Ancho, zFormatStr.TipoAlineado.Centro)
                 printer.EscribirTexto(line)
-                line = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), work.Ancho, zFormatStr.TipoAlineado.Centrado)
+                line = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), work.Ancho, zFormatStr.TipoAlineado.Centro)
                 printer.EscribirTexto(line)
-                line = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), work.Ancho, zFormatStr.TipoAlineado.Centrado)
+                line = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), work.Ancho, zFormatStr.TipoAlineado.Centro)
                 printer.EscribirTexto(line)
-                line = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), work.Ancho, zFormatStr.TipoAlineado.Centrado)
+                line = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), work.Ancho, zFormatStr.TipoAlineado.Centro)
                 printer.EscribirTexto(line)
                 printer.EscribirTexto(" ")
             End If
@@ -168,7 +168,7 @@ Partial Public Class SalesReports3
             End If
             printer.EscribirTexto(work.Ralla)
             printer.EscribirTexto(" ")
-            line = zFormatStr.sString(Traducs.Traducs.Traduc(5900), work.Ancho, zFormatStr.TipoAlineado.Centrado)
+            line = zFormatStr.sString(Traducs.Traducs.Traduc(5900), work.Ancho, zFormatStr.TipoAlineado.Centro)
             printer.EscribirTexto(line)
         End Sub
     End Class

@@ -49,16 +49,16 @@ Partial Public Class SalesReports3
             ' The company block is printed only when a company name is given. The address, town
             ' and tax id lines depend on that name too.
             If CType(Parametro("ParamNombreEmp"), String) <> "" Then
-                Linea = zFormatStr.sString(CType(Parametro("ParamNombreEmp"), String), Var.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Linea = zFormatStr.sString(CType(Parametro("ParamNombreEmp"), String), Var.Ancho, zFormatStr.TipoAlineado.Centro)
                 InforImp.EscribirTexto(Linea)
 
-                Linea = zFormatStr.sString(CType(Parametro("ParamDireccionEmp"), String), Var.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Linea = zFormatStr.sString(CType(Parametro("ParamDireccionEmp"), String), Var.Ancho, zFormatStr.TipoAlineado.Centro)
                 InforImp.EscribirTexto(Linea)
 
-                Linea = zFormatStr.sString(CType(Parametro("ParamPoblacionEmp"), String), Var.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Linea = zFormatStr.sString(CType(Parametro("ParamPoblacionEmp"), String), Var.Ancho, zFormatStr.TipoAlineado.Centro)
                 InforImp.EscribirTexto(Linea)
 
-                Linea = zFormatStr.sString(CType(Parametro("ParamNifEmp"), String), Var.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Linea = zFormatStr.sString(CType(Parametro("ParamNifEmp"), String), Var.Ancho, zFormatStr.TipoAlineado.Centro)
                 InforImp.EscribirTexto(Linea)
 
                 InforImp.EscribirTexto(" ")
@@ -218,7 +218,7 @@ Partial Public Class SalesReports3
 
             End If
             InforImp.EscribirTexto(Var.Ralla)
-            InforImp.EscribirTexto(zFormatStr.sString("RESUMEN POR FORMAS DE PAGO", Var.Ancho, zFormatStr.TipoAlineado.Centrado))
+            InforImp.EscribirTexto(zFormatStr.sString("RESUMEN POR FORMAS DE PAGO", Var.Ancho, zFormatStr.TipoAlineado.Centro))
             InforImp.EscribirTexto(" ")
             ' The columns line up with the rows below. The header is 14+13+7 = 34 characters, each
             ' row is 2+1+20+1+10 = 34, and the total line is 5+19+10 = 34.
@@ -243,7 +243,7 @@ Partial Public Class SalesReports3
             InforImp.EscribirTexto(Var.Ralla)
 
             InforImp.EscribirTexto(" ")
-            Linea = zFormatStr.sString(Traduc(5900), Var.Ancho, zFormatStr.TipoAlineado.Centrado)
+            Linea = zFormatStr.sString(Traduc(5900), Var.Ancho, zFormatStr.TipoAlineado.Centro)
             InforImp.EscribirTexto(Linea)
 
         End Sub

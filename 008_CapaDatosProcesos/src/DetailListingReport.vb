@@ -42,13 +42,13 @@ Partial Public Class SalesReports3
             ' The company block prints only when a company name is set. Address, town and tax id
             ' then print even if blank.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                campo1 = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                campo1 = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 ig.EscribirTexto(campo1)
-                campo1 = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                campo1 = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 ig.EscribirTexto(campo1)
-                campo1 = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                campo1 = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 ig.EscribirTexto(campo1)
-                campo1 = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                campo1 = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 ig.EscribirTexto(campo1)
                 ig.EscribirTexto(" ")
             End If
@@ -127,7 +127,7 @@ Partial Public Class SalesReports3
                 campo3 = zFormatStr.sDecimal(totalGeneral, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 ig.EscribirTexto(Traducs.Traducs.Traduc(3777) & campo1 & " " & campo2 & " " & campo3)
                 ig.EscribirTexto(vt.Ralla)
-                campo1 = zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreMoneda, vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                campo1 = zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreMoneda, vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 ig.EscribirTexto(campo1)
                 ig.EscribirTexto(" ")
                 ig.EscribirTexto("% " & NombreImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreMoneda)
@@ -143,7 +143,7 @@ Partial Public Class SalesReports3
                 Next
                 ig.EscribirTexto(vt.Ralla)
 
-                ig.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6125), vt.Ancho, zFormatStr.TipoAlineado.Centrado))
+                ig.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6125), vt.Ancho, zFormatStr.TipoAlineado.Centro))
                 ig.EscribirTexto(" ")
                 ig.EscribirTexto(Traducs.Traducs.Traduc(5251) & "           " & Traducs.Traducs.Traduc(6126) & "    " & Traducs.Traducs.Traduc(3370))
                 ' Payment totals restart per terminal. They add only the printed rows, so they
@@ -172,7 +172,7 @@ Partial Public Class SalesReports3
                 ig.EscribirTexto(" ")
             Next indice
             ' The closing line prints once, after all terminal blocks.
-            campo1 = zFormatStr.sString(Traducs.Traducs.Traduc(5900), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+            campo1 = zFormatStr.sString(Traducs.Traducs.Traduc(5900), vt.Ancho, zFormatStr.TipoAlineado.Centro)
             ig.EscribirTexto(campo1)
         End Sub
     End Class

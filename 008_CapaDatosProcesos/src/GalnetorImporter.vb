@@ -258,7 +258,7 @@ Partial Public Class GalnetorImporter
                     Continue For
                 End If
 
-                If Not CapaUtil.zDecimales.TryParseBdp(ValorCampo(1), Codigo) Then
+                If Not CapaUtil.zDecimales.TryParseRenverel(ValorCampo(1), Codigo) Then
                     If Rapport Then
                         Detalle &= String.Format("EL CÓDIGO {0} NO ES VÁLIDO >>> {1}", ValorCampo(1), TextoLinea) & Chr(13) + Chr(10)
                     End If
@@ -550,7 +550,7 @@ Partial Public Class GalnetorImporter
                     ValorAux = ValorAux.TrimStart("0"c)
                 End If
 
-                If Not CapaUtil.zDecimales.TryParseBdp(ValorAux, Codigo) Then
+                If Not CapaUtil.zDecimales.TryParseRenverel(ValorAux, Codigo) Then
                     If Rapport Then
                         Detalle &= String.Format("EL CÓDIGO {0} NO ES VÁLIDO >>> {1}", ValorAux, TextoLinea) & Chr(13) + Chr(10)
                     End If
@@ -575,7 +575,7 @@ Partial Public Class GalnetorImporter
                     ValorAux = ValorAux.TrimStart("0"c)
                 End If
 
-                If Not CapaUtil.zDecimales.TryParseBdp(ValorAux, CodigoAlternativo) Then
+                If Not CapaUtil.zDecimales.TryParseRenverel(ValorAux, CodigoAlternativo) Then
                     If Rapport Then
                         Detalle &= String.Format("EL CÓDIGO ALTERNATIVO {0} NO ES VÁLIDO >>> {1}", ValorAux, TextoLinea) & Chr(13) + Chr(10)
                     End If
@@ -781,7 +781,7 @@ Partial Public Class GalnetorImporter
                     ValorAux = ValorAux.TrimStart("0"c)
                 End If
 
-                If Not CapaUtil.zDecimales.TryParseBdp(ValorAux, CodigoArticulo) Then
+                If Not CapaUtil.zDecimales.TryParseRenverel(ValorAux, CodigoArticulo) Then
                     If Rapport Then
                         Detalle &= String.Format("EL CÓDIGO {0} NO ES VÁLIDO >>> {1}", ValorAux, TextoLinea) & Chr(13) + Chr(10)
                     End If
@@ -1142,7 +1142,7 @@ Partial Public Class GalnetorImporter
                         ' Leading zeros are removed before parsing, and the report shows the code
                         ' without them.
                         Articulo = Articulo.TrimStart("0"c)
-                        If Not CapaUtil.zDecimales.TryParseBdp(Articulo, CodigoArticulo) Then
+                        If Not CapaUtil.zDecimales.TryParseRenverel(Articulo, CodigoArticulo) Then
                             If Rapport Then
                                 Detalle &= String.Format("EL CÓDIGO DEL ARTÍCULO {0} NO ES VÁLIDO >>> {1}", Articulo, TextoLinea) & Chr(13) + Chr(10)
                             End If

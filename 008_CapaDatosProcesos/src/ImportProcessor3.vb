@@ -252,7 +252,7 @@ Partial Public Class ImportProcessor3
                             Continue For
                         End If
                         fields(2) = fields(2).TrimStart({"0"c})
-                        If Not zDecimales.TryParseBdp(fields(2), articleCode) Then
+                        If Not zDecimales.TryParseRenverel(fields(2), articleCode) Then
                             If report Then reportText &= String.Format("EL CÓDIGO {0} NO ES VÁLIDO >>> {1}", fields(2), line) & vbNewLine
                             Continue For
                         End If
@@ -285,7 +285,7 @@ Partial Public Class ImportProcessor3
                             Continue For
                         End If
                         fields(12) = fields(12).TrimStart({"0"c})
-                        If Not zDecimales.TryParseBdp(fields(12), familyCode) Then
+                        If Not zDecimales.TryParseRenverel(fields(12), familyCode) Then
                             If report Then reportText &= String.Format("EL CÓDIGO DE FAMILIA {0} NO ES VÁLIDO >>> {1}", fields(12), line) & vbNewLine
                             Continue For
                         End If
@@ -341,7 +341,7 @@ Partial Public Class ImportProcessor3
                             Continue For
                         End If
                         fields(13) = fields(13).TrimStart({"0"c})
-                        If Not zDecimales.TryParseBdp(fields(13), subfamilyCode) Then
+                        If Not zDecimales.TryParseRenverel(fields(13), subfamilyCode) Then
                             If report Then reportText &= String.Format("EL CÓDIGO DE SUBFAMILIA {0} NO ES VÁLIDO >>> {1}", fields(13), line) & vbNewLine
                             Continue For
                         End If
@@ -454,7 +454,7 @@ Partial Public Class ImportProcessor3
                             If report Then reportText &= String.Format("EL CÓDIGO {0} NO ES UN NÚMERO ENTERO >>> {1}", altFields(2), line) & vbNewLine
                         Else
                             altFields(2) = altFields(2).TrimStart({"0"c})
-                            If Not zDecimales.TryParseBdp(altFields(2), articleCode) Then
+                            If Not zDecimales.TryParseRenverel(altFields(2), articleCode) Then
                                 If report Then reportText &= String.Format("EL CÓDIGO {0} NO ES VÁLIDO >>> {1}", altFields(2), line) & vbNewLine
                             ElseIf articleCode <= 0 Then
                                 If report Then reportText &= String.Format("EL CÓDIGO {0} DEBE SER MAYOR QUE CERO >>> {1}", articleCode, line) & vbNewLine
@@ -462,7 +462,7 @@ Partial Public Class ImportProcessor3
                                 If report Then reportText &= String.Format("EL CÓDIGO ALTERNATIVO {0} NO ES UN NÚMERO ENTERO >>> {1}", altFields(3), line) & vbNewLine
                             Else
                                 altFields(3) = altFields(3).TrimStart({"0"c})
-                                If Not zDecimales.TryParseBdp(altFields(3), alternativeCode) Then
+                                If Not zDecimales.TryParseRenverel(altFields(3), alternativeCode) Then
                                     If report Then reportText &= String.Format("EL CÓDIGO ALTERNATIVO {0} NO ES VÁLIDO >>> {1}", altFields(3), line) & vbNewLine
                                 ElseIf alternativeCode <= 0 Then
                                     If report Then reportText &= String.Format("EL CÓDIGO ALTERNATIVO {0} DEBE SER MAYOR QUE CERO >>> {1}", alternativeCode, line) & vbNewLine
@@ -608,7 +608,7 @@ Partial Public Class ImportProcessor3
                                 Continue For
                             End If
                             fields(2) = fields(2).TrimStart({"0"c})
-                            If Not zDecimales.TryParseBdp(fields(2), articleCode) Then
+                            If Not zDecimales.TryParseRenverel(fields(2), articleCode) Then
                                 If report Then reportText &= String.Format("EL CÓDIGO {0} NO ES VÁLIDO >>> {1}", fields(2), line) & vbNewLine
                                 Continue For
                             End If
@@ -986,7 +986,7 @@ Partial Public Class ImportProcessor3
                                     Continue For
                                 End If
                                 lineFields(2) = lineFields(2).TrimStart({"0"c})
-                                If Not zDecimales.TryParseBdp(lineFields(2), articleCode) Then
+                                If Not zDecimales.TryParseRenverel(lineFields(2), articleCode) Then
                                     If report Then reportText &= String.Format("EL CÓDIGO DEL ARTÍCULO {0} NO ES VÁLIDO >>> {1}", lineFields(2), line) & vbNewLine
                                     Continue For
                                 End If

@@ -907,7 +907,7 @@ Partial Public Class ImportProcessor4
                         ' units.
                         If beca.GetUpperBound(0) >= Campo_Descripcion Then
                             'Detectar Código
-                            If Not zDecimales.TryParseBdp(beca(1), lCodArticulo) Then
+                            If Not zDecimales.TryParseRenverel(beca(1), lCodArticulo) Then
                                 If lRapport Then
                                     eltxt += String.Format("EL CÓDIGO DEL ARTÍCULO {0} NO ES VÁLIDO >>> {1}", beca(1), precArray) & vbCrLf
                                 End If
@@ -941,7 +941,7 @@ Partial Public Class ImportProcessor4
                             ' file.
                             lDescripcion = ArtA.yby.Descripcion
 
-                            If Not zDecimales.TryParseBdp(beca(8), lUnidades) Then
+                            If Not zDecimales.TryParseRenverel(beca(8), lUnidades) Then
                                 If lRapport Then
                                     eltxt += String.Format("EL CAMPO 'UNIDADES' {0} NO ES CORRECTO >>> {1}", beca(8), precArray) & vbCrLf
                                 End If
@@ -949,7 +949,7 @@ Partial Public Class ImportProcessor4
                             End If
 
                             'Detectar precio
-                            If Not zDecimales.TryParseBdp(beca(15), lPrecio) Then
+                            If Not zDecimales.TryParseRenverel(beca(15), lPrecio) Then
                                 If lRapport Then
                                     eltxt += String.Format("EL CAMPO 'IMPORTE UNITARIO' {0} NO ES CORRECTO >>> {1}", beca(15), precArray) & vbCrLf
                                 End If

@@ -859,7 +859,7 @@ Partial Public Class ImportRoutines
                                 ' An error on a single LIN line only skips that line and leaves
                                 ' hasErrors unset. The note is still saved with the lines that
                                 ' passed.
-                                If Not CapaUtil.zDecimales.TryParseBdp(fields(1), articleCode) Then
+                                If Not CapaUtil.zDecimales.TryParseRenverel(fields(1), articleCode) Then
                                     If writeReport Then
                                         report &= String.Format("EL CÓDIGO DEL ARTÍCULO {0} NO ES VÁLIDO >>> {1}", fields(1), line) & vbCrLf
                                     End If
@@ -888,13 +888,13 @@ Partial Public Class ImportRoutines
                                 ' from the file.
                                 description = article.yby.Descripcion
                                 ' Field 8 holds the units and field 15 the unit price.
-                                If Not CapaUtil.zDecimales.TryParseBdp(fields(8), quantity) Then
+                                If Not CapaUtil.zDecimales.TryParseRenverel(fields(8), quantity) Then
                                     If writeReport Then
                                         report &= String.Format("EL CAMPO 'UNIDADES' {0} NO ES CORRECTO >>> {1}", fields(8), line) & vbCrLf
                                     End If
                                     Continue For
                                 End If
-                                If Not CapaUtil.zDecimales.TryParseBdp(fields(15), unitPrice) Then
+                                If Not CapaUtil.zDecimales.TryParseRenverel(fields(15), unitPrice) Then
                                     If writeReport Then
                                         report &= String.Format("EL CAMPO 'IMPORTE UNITARIO' {0} NO ES CORRECTO >>> {1}", fields(15), line) & vbCrLf
                                     End If

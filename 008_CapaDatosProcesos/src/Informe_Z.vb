@@ -48,13 +48,13 @@ Partial Public Class CashCountReport
         VarTrabajo.Ralla = New String("-"c, VarTrabajo.Ancho)
         'Primera información
         If CStr(Parametro("ParamNombreEmp")) <> "" Then
-            Cadena1 = CapaUtil.zFormatStr.sString(Parametro("ParamNombreEmp"), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+            Cadena1 = CapaUtil.zFormatStr.sString(Parametro("ParamNombreEmp"), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             Imp.EscribirTexto(Cadena1)
-            Cadena1 = CapaUtil.zFormatStr.sString(Parametro("ParamDireccionEmp"), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+            Cadena1 = CapaUtil.zFormatStr.sString(Parametro("ParamDireccionEmp"), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             Imp.EscribirTexto(Cadena1)
-            Cadena1 = CapaUtil.zFormatStr.sString(Parametro("ParamPoblacionEmp"), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+            Cadena1 = CapaUtil.zFormatStr.sString(Parametro("ParamPoblacionEmp"), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             Imp.EscribirTexto(Cadena1)
-            Cadena1 = CapaUtil.zFormatStr.sString(Parametro("ParamNifEmp"), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+            Cadena1 = CapaUtil.zFormatStr.sString(Parametro("ParamNifEmp"), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             Imp.EscribirTexto(Cadena1)
             Imp.EscribirTexto(" ")
         End If
@@ -323,7 +323,7 @@ Partial Public Class CashCountReport
         Imp.EscribirTexto("")
         Imp.EscribirTexto("")
 
-        Imp.EscribirTexto(CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5900), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado))
+        Imp.EscribirTexto(CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5900), VarTrabajo.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
 
     End Sub
 End Class

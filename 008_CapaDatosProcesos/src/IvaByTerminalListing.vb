@@ -37,16 +37,16 @@ Partial Public Class SalesReports3
             '''' Imprimimos los datos de la empresa
             If CStr(Me.Parametro("ParamNombreEmp")) <> "" Then
                 Dim LineaEmp As String
-                LineaEmp = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamNombreEmp")), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                LineaEmp = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamNombreEmp")), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 m_clsImpresionGeneral.EscribirTexto(LineaEmp)
 
-                LineaEmp = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamDireccionEmp")), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                LineaEmp = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamDireccionEmp")), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 m_clsImpresionGeneral.EscribirTexto(LineaEmp)
 
-                LineaEmp = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamPoblacionEmp")), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                LineaEmp = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamPoblacionEmp")), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 m_clsImpresionGeneral.EscribirTexto(LineaEmp)
 
-                LineaEmp = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamNifEmp")), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                LineaEmp = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamNifEmp")), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 m_clsImpresionGeneral.EscribirTexto(LineaEmp)
 
                 m_clsImpresionGeneral.EscribirTexto(" ")
@@ -307,7 +307,7 @@ Partial Public Class SalesReports3
                 m_clsImpresionGeneral.EscribirTexto(Traduc(3777).ToUpper & "   " & Base & "     " & Iva & " " & Total)
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
 
-                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & aayk, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado))
+                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & aayk, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
                 m_clsImpresionGeneral.EscribirTexto(" ")
                 m_clsImpresionGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     " & "TOTAL")
 
@@ -330,8 +330,8 @@ Partial Public Class SalesReports3
             ' The overall summary prints only when there are at least two terminals (n > 0). azdg
             ' is read unfiltered.
             If n > 0 Then
-                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString("TOTAL GENERAL", Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado))
-                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & aayk, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado))
+                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString("TOTAL GENERAL", Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
+                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & aayk, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
                 m_clsImpresionGeneral.EscribirTexto(" ")
                 m_clsImpresionGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     " & "TOTAL")
 
@@ -349,7 +349,7 @@ Partial Public Class SalesReports3
             End If
 
             ' The closing line prints once after all blocks, even when there are no terminals.
-            FechaT = CapaUtil.zFormatStr.sString(Traduc(5900), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+            FechaT = CapaUtil.zFormatStr.sString(Traduc(5900), Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             m_clsImpresionGeneral.EscribirTexto(FechaT)
         End Sub
     End Class

@@ -63,19 +63,19 @@ Partial Public Class SalesReports3
             'Impresion de datos de la empresa
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
                 'Impresion del Nombre de la Empresa
-                Texto = zFormatStr.sString(Parametro("ParamNombreEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Texto = zFormatStr.sString(Parametro("ParamNombreEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 zClsImp.EscribirTexto(Texto)
 
                 'ParamDireccionEmp
-                Texto = zFormatStr.sString(Parametro("ParamDireccionEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Texto = zFormatStr.sString(Parametro("ParamDireccionEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 zClsImp.EscribirTexto(Texto)
 
                 'ParamPoblacionEmp
-                Texto = zFormatStr.sString(Parametro("ParamPoblacionEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Texto = zFormatStr.sString(Parametro("ParamPoblacionEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 zClsImp.EscribirTexto(Texto)
 
                 'ParamNifEmp
-                Texto = zFormatStr.sString(Parametro("ParamNifEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Texto = zFormatStr.sString(Parametro("ParamNifEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 zClsImp.EscribirTexto(Texto)
 
                 zClsImp.EscribirTexto(" ")
@@ -215,7 +215,7 @@ Partial Public Class SalesReports3
                 'Tipos de IVA
                 'Impresion Titulo de listado
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
-                sBase = zFormatStr.sString(Traduc(6121) & monedero, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sBase = zFormatStr.sString(Traduc(6121) & monedero, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 zClsImp.EscribirTexto(sBase)
                 zClsImp.EscribirTexto(" ")
                 sIVA = "% " & NombreImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & monedero
@@ -235,7 +235,7 @@ Partial Public Class SalesReports3
                 'Formas de Pago
                 'Impresion Titulo de listado de Formas de Pago
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
-                sBase = zFormatStr.sString(Traduc(6125), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sBase = zFormatStr.sString(Traduc(6125), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 zClsImp.EscribirTexto(sBase)
                 zClsImp.EscribirTexto(" ")
                 sIVA = Traduc(5251) & "           " & Traduc(6126) & "    " & Traduc(3370)
@@ -278,7 +278,7 @@ Partial Public Class SalesReports3
 
             Next
             'Total
-            sCampo2 = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+            sCampo2 = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             zClsImp.EscribirTexto(sCampo2)
         End Sub
 

@@ -159,11 +159,11 @@ Partial Public Class SalesReports3
                             If TotalTurnos <> -1 Then
                                 Impresion.EscribirTexto(" ")
 
-                                sLinea = zFormatStr.sString("TOTAL TURNO .......  ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                                sLinea = zFormatStr.sString("TOTAL TURNO .......  ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                                 Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                                 Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                                 Impresion.EscribirTexto("   " & sLinea & " " & Caracteres_Seis)
-                                sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                                sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                                 Impresion.EscribirTexto("   " & sLinea & "    " & Caracteres_Dos)
 
                                 Importe_Entrada = 0
@@ -198,11 +198,11 @@ Partial Public Class SalesReports3
                         If rTurno.Turno <> TotalTurnos Then
                             If TotalTurnos <> -1 Then
                                 Impresion.EscribirTexto(" ")
-                                sLinea = zFormatStr.sString("TOTAL TURNO .......  ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                                sLinea = zFormatStr.sString("TOTAL TURNO .......  ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                                 Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                                 Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                                 Impresion.EscribirTexto("   " & sLinea & " " & Caracteres_Seis)
-                                sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                                sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                                 Impresion.EscribirTexto("   " & sLinea & "    " & Caracteres_Dos)
 
                                 Importe_Entrada = 0
@@ -229,7 +229,7 @@ Partial Public Class SalesReports3
                         End If
                         Caracteres_Dos = ""
                         Caracteres_Tres = ""
-                        sLinea = zFormatStr.sDecimal(rTurno.FormaPago, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izqda)
+                        sLinea = zFormatStr.sDecimal(rTurno.FormaPago, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         Concepto = rTurno.Concepto
                         ' Voucher payment types get a suffix. This can push the concept past the
                         ' column width, which the split below handles.
@@ -262,12 +262,12 @@ Partial Public Class SalesReports3
                         End If
                         Datos_Empleado = zFormatStr.sDecimal(rTurno.Empleado, zFormatStr.TipoDecimales.Ninguno, 0, False, False, 2, zFormatStr.TipoAlineado.Derecha)
                         If Concep2 <> "" Then
-                            Caracteres_Seis = zFormatStr.sString(Concep1, p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                            Caracteres_Seis = zFormatStr.sString(Concep1, p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                             Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & " " & Caracteres_Dos & "    " & Caracteres_Tres & " " & Datos_Empleado)
-                            Caracteres_Seis = zFormatStr.sString(Concep2, p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                            Caracteres_Seis = zFormatStr.sString(Concep2, p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                             Impresion.EscribirTexto("   " & Caracteres_Seis)
                         Else
-                            Caracteres_Seis = zFormatStr.sString(Concep1, p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                            Caracteres_Seis = zFormatStr.sString(Concep1, p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                             Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & " " & Caracteres_Dos & "    " & Caracteres_Tres & " " & Datos_Empleado)
                         End If
 
@@ -285,11 +285,11 @@ Partial Public Class SalesReports3
                 ' and closing employee are printed here using the last date seen.
                 If TotalTurnos <> -1 Then
                     Impresion.EscribirTexto(" ")
-                    sLinea = zFormatStr.sString("TOTAL TURNO ....... ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                    sLinea = zFormatStr.sString("TOTAL TURNO ....... ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                     Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                     Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                     Impresion.EscribirTexto("   " & sLinea & " " & Caracteres_Seis)
-                    sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izqda)
+                    sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                     Impresion.EscribirTexto("   " & sLinea & "    " & Caracteres_Dos)
 
                     'aqui sacamos el empleado con el turno 
@@ -311,15 +311,15 @@ Partial Public Class SalesReports3
                 End If
                 Impresion.EscribirTexto(VarTrabajo.Ralla)
                 'mostramos los datos totales
-                sLinea = zFormatStr.sString(Traduc(6381), 20, zFormatStr.TipoAlineado.Izqda)
+                sLinea = zFormatStr.sString(Traduc(6381), 20, zFormatStr.TipoAlineado.Izquierda)
                 Caracteres_Seis = zFormatStr.sDecimal(Total_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis)
-                sLinea = zFormatStr.sString(Traduc(6382), 20, zFormatStr.TipoAlineado.Izqda)
+                sLinea = zFormatStr.sString(Traduc(6382), 20, zFormatStr.TipoAlineado.Izquierda)
                 Caracteres_Seis = zFormatStr.sDecimal(Total_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis)
                 ' Net is entries minus exits. For example, 150.00 in and 40.00 out gives 110.00.
                 Dim TotalEnCajalinea1 As Decimal = Total_Entrada - Total_Salida
-                sLinea = zFormatStr.sString(Traduc(6383), 20, zFormatStr.TipoAlineado.Izqda)
+                sLinea = zFormatStr.sString(Traduc(6383), 20, zFormatStr.TipoAlineado.Izquierda)
                 Caracteres_Seis = zFormatStr.sDecimal(TotalEnCajalinea1, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis)
                 Impresion.EscribirTexto(VarTrabajo.Ralla)
@@ -333,8 +333,8 @@ Partial Public Class SalesReports3
                 ' (Cadena1) and its amount (Numerico2).
                 For Each Fp In FormasPagoArqueo
                     If Fp.Terminal = Arr_Terminal(Terminal) Then
-                        sLinea = zFormatStr.sDecimal(Fp.Numerico1, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izqda)
-                        Caracteres_Seis = zFormatStr.sString(Fp.Cadena1, 20, zFormatStr.TipoAlineado.Izqda)
+                        sLinea = zFormatStr.sDecimal(Fp.Numerico1, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        Caracteres_Seis = zFormatStr.sString(Fp.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
                         Caracteres_Dos = zFormatStr.sDecimal(Fp.Numerico2, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & "  " & Caracteres_Dos)
                         Total_Entrada += Fp.Numerico2
@@ -366,8 +366,8 @@ Partial Public Class SalesReports3
                 ' assigned, so a method with an empty description is still listed.
                 For i = 1 To 99
                     If Not Descripcion_FormaPago(i) Is Nothing Then
-                        sLinea = zFormatStr.sDecimal(Total_EntradaFp(i), zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izqda)
-                        Caracteres_Seis = zFormatStr.sString(Descripcion_FormaPago(i), 20, zFormatStr.TipoAlineado.Izqda)
+                        sLinea = zFormatStr.sDecimal(Total_EntradaFp(i), zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        Caracteres_Seis = zFormatStr.sString(Descripcion_FormaPago(i), 20, zFormatStr.TipoAlineado.Izquierda)
                         Caracteres_Dos = zFormatStr.sDecimal(Total_SalidaFp(i), zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & "  " & Caracteres_Dos)
                         ' Acumulador starts at zero by default and is only added to here.
@@ -394,8 +394,8 @@ Partial Public Class SalesReports3
                 ' Bank deposits are listed in order of Numerico1 with the same three-column layout
                 ' as the payment-method lines.
                 For Each row In IngresosBancarios.Select("", "Numerico1")
-                    sLinea = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izqda)
-                    Caracteres_Seis = zFormatStr.sString(row.Cadena1, 20, zFormatStr.TipoAlineado.Izqda)
+                    sLinea = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                    Caracteres_Seis = zFormatStr.sString(row.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
                     Caracteres_Dos = zFormatStr.sDecimal(row.Numerico2, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & "  " & Caracteres_Dos)
                 Next

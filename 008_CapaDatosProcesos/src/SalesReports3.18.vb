@@ -38,13 +38,13 @@ Partial Public Class SalesReports3
             ' The company header prints once, and only when a company name is set. The address,
             ' town and tax id lines then print even if they are empty.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                ValorCampo = sString(CStr(Parametro("ParamNombreEmp")), aIVar.Ancho, TipoAlineado.Centrado)
+                ValorCampo = sString(CStr(Parametro("ParamNombreEmp")), aIVar.Ancho, TipoAlineado.Centro)
                 Call aImpresion.EscribirTexto(ValorCampo)
-                ValorCampo = sString(CStr(Parametro("ParamDireccionEmp")), aIVar.Ancho, TipoAlineado.Centrado)
+                ValorCampo = sString(CStr(Parametro("ParamDireccionEmp")), aIVar.Ancho, TipoAlineado.Centro)
                 Call aImpresion.EscribirTexto(ValorCampo)
-                ValorCampo = sString(CStr(Parametro("ParamPoblacionEmp")), aIVar.Ancho, TipoAlineado.Centrado)
+                ValorCampo = sString(CStr(Parametro("ParamPoblacionEmp")), aIVar.Ancho, TipoAlineado.Centro)
                 Call aImpresion.EscribirTexto(ValorCampo)
-                ValorCampo = sString(CStr(Parametro("ParamNifEmp")), aIVar.Ancho, TipoAlineado.Centrado)
+                ValorCampo = sString(CStr(Parametro("ParamNifEmp")), aIVar.Ancho, TipoAlineado.Centro)
                 Call aImpresion.EscribirTexto(ValorCampo)
                 Call aImpresion.EscribirTexto(" ")
             End If
@@ -306,7 +306,7 @@ Partial Public Class SalesReports3
                 Call aImpresion.EscribirTexto(Traduc(3777) & "   " & ValorCampo & "     " & ValorCampo2 & " " & ValorCampo3)
                 Call aImpresion.EscribirTexto(aIVar.Ralla)
 
-                Call aImpresion.EscribirTexto(sString(Traduc(6118) & gsTLU, aIVar.Ancho, TipoAlineado.Centrado))
+                Call aImpresion.EscribirTexto(sString(Traduc(6118) & gsTLU, aIVar.Ancho, TipoAlineado.Centro))
                 Call aImpresion.EscribirTexto(" ")
                 Call aImpresion.EscribirTexto("% " & gsLiteralIva & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & gsTLU & "     TOTAL")
 
@@ -332,9 +332,9 @@ Partial Public Class SalesReports3
             ' when there are two or more terminals.
             If iPosTerm > 0 Then
 
-                Call aImpresion.EscribirTexto(sString("TOTAL GENERAL", aIVar.Ancho, TipoAlineado.Centrado))
+                Call aImpresion.EscribirTexto(sString("TOTAL GENERAL", aIVar.Ancho, TipoAlineado.Centro))
 
-                Call aImpresion.EscribirTexto(sString(Traduc(6118) & gsTLU, aIVar.Ancho, TipoAlineado.Centrado))
+                Call aImpresion.EscribirTexto(sString(Traduc(6118) & gsTLU, aIVar.Ancho, TipoAlineado.Centro))
                 Call aImpresion.EscribirTexto(" ")
                 Call aImpresion.EscribirTexto("% " & gsLiteralIva & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & gsTLU & "     TOTAL")
 
@@ -355,7 +355,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            ValorCampo = sString(Traduc(5900), aIVar.Ancho, TipoAlineado.Centrado)
+            ValorCampo = sString(Traduc(5900), aIVar.Ancho, TipoAlineado.Centro)
             Call aImpresion.EscribirTexto(ValorCampo)
 
         End Sub

@@ -42,16 +42,16 @@ Partial Public Class SalesReports3
             ' The company block prints only when the name is set. The address, town and tax id
             ' lines then print even if they are empty.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                cad1 = sString(CStr(Parametro("ParamNombreEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                cad1 = sString(CStr(Parametro("ParamNombreEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 xImpresoraGeneral.EscribirTexto(cad1)
 
-                cad1 = sString(CStr(Parametro("ParamDireccionEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                cad1 = sString(CStr(Parametro("ParamDireccionEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 xImpresoraGeneral.EscribirTexto(cad1)
 
-                cad1 = sString(CStr(Parametro("ParamPoblacionEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                cad1 = sString(CStr(Parametro("ParamPoblacionEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 xImpresoraGeneral.EscribirTexto(cad1)
 
-                cad1 = sString(CStr(Parametro("ParamNifEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                cad1 = sString(CStr(Parametro("ParamNifEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 xImpresoraGeneral.EscribirTexto(cad1)
 
                 xImpresoraGeneral.EscribirTexto(" ")
@@ -317,7 +317,7 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(Traduc(3777) & "     " & Cad3 & " " & Cad4 & " " & Cad5)
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
 
-                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & aayk, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centrado))
+                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & aayk, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 xImpresoraGeneral.EscribirTexto(" ")
                 xImpresoraGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068).ToUpper() & "      " & Traduc(6122) & " " & aayk)
 
@@ -339,8 +339,8 @@ Partial Public Class SalesReports3
             ' Items > 0 means at least two terminals. azdm is read unfiltered, and its TOTAL
             ' column is Numerico2 plus Numerico3.
             If Items > 0 Then
-                xImpresoraGeneral.EscribirTexto(sString("TOTAL GENERAL", xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centrado))
-                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & aayk, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centrado))
+                xImpresoraGeneral.EscribirTexto(sString("TOTAL GENERAL", xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
+                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & aayk, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 xImpresoraGeneral.EscribirTexto(" ")
                 xImpresoraGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     TOTAL")
                 For Each rTotal As DsInformes.IvaRow In azdm.Select
@@ -355,7 +355,7 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(" ")
             End If
 
-            cad1 = sString(Traduc(5900), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+            cad1 = sString(Traduc(5900), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             xImpresoraGeneral.EscribirTexto(cad1)
         End Sub
 

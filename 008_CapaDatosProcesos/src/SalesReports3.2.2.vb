@@ -30,16 +30,16 @@ Partial Public Class SalesReports3
             ' The address, town and tax-id lines are printed only when a company name is set, and
             ' then even if they are empty.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                sCadena = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), VT.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sCadena = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), VT.Ancho, zFormatStr.TipoAlineado.Centro)
                 oPDE.EscribirTexto(sCadena)
 
-                sCadena = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), VT.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sCadena = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), VT.Ancho, zFormatStr.TipoAlineado.Centro)
                 oPDE.EscribirTexto(sCadena)
 
-                sCadena = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), VT.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sCadena = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), VT.Ancho, zFormatStr.TipoAlineado.Centro)
                 oPDE.EscribirTexto(sCadena)
 
-                sCadena = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), VT.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sCadena = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), VT.Ancho, zFormatStr.TipoAlineado.Centro)
                 oPDE.EscribirTexto(sCadena)
                 oPDE.EscribirTexto(" ")
             End If
@@ -217,16 +217,16 @@ Partial Public Class SalesReports3
 
             oPDE.EscribirTexto(VT.Ralla)
             oPDE.EscribirTexto(" ")
-            sCadena = CapaUtil.zFormatStr.sString(Traduc(5987), VT.Ancho, zFormatStr.TipoAlineado.Centrado)
+            sCadena = CapaUtil.zFormatStr.sString(Traduc(5987), VT.Ancho, zFormatStr.TipoAlineado.Centro)
             oPDE.EscribirTexto(sCadena)
 
-            sCadena = CapaUtil.zFormatStr.sString(Traduc(5988), VT.Ancho, zFormatStr.TipoAlineado.Centrado)
+            sCadena = CapaUtil.zFormatStr.sString(Traduc(5988), VT.Ancho, zFormatStr.TipoAlineado.Centro)
             oPDE.EscribirTexto(sCadena)
 
-            sCadena = CapaUtil.zFormatStr.sString(Traduc(5989) & Me.PrefijoCierre, VT.Ancho, zFormatStr.TipoAlineado.Centrado)
+            sCadena = CapaUtil.zFormatStr.sString(Traduc(5989) & Me.PrefijoCierre, VT.Ancho, zFormatStr.TipoAlineado.Centro)
             oPDE.EscribirTexto(sCadena)
             oPDE.EscribirTexto(" ")
-            sCadena = CapaUtil.zFormatStr.sString(Traduc(5900), VT.Ancho, zFormatStr.TipoAlineado.Centrado)
+            sCadena = CapaUtil.zFormatStr.sString(Traduc(5900), VT.Ancho, zFormatStr.TipoAlineado.Centro)
             oPDE.EscribirTexto(sCadena)
 
         End Sub

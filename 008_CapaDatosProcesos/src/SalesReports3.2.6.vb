@@ -40,16 +40,16 @@ Partial Public Class SalesReports3
             ' tax id still takes its line.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNombreEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNombreEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamDireccionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamDireccionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamPoblacionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamPoblacionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNifEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNifEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
                 Impresora.EscribirTexto(" ")
@@ -208,7 +208,7 @@ Partial Public Class SalesReports3
             ' The closing line is centered over the full width.
             NombreFamiliaFormateado = zFormatStr.sString(Traducs.Traducs.Traduc(5900),
                                                              DatosImpresion.Ancho,
-                                                             zFormatStr.TipoAlineado.Centrado)
+                                                             zFormatStr.TipoAlineado.Centro)
 
             Impresora.EscribirTexto(NombreFamiliaFormateado)
         End Sub

@@ -117,7 +117,7 @@ Partial Public Class SalesReports3
             Cadena9 = ""
             For aDo As Integer = 0 To Puntero
                 'Seccion(1)
-                Cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.DescripcionTerminal(aValores(aDo)), 40, CapaUtil.zFormatStr.TipoAlineado.Izdo)
+                Cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.DescripcionTerminal(aValores(aDo)), 40, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 Cadena3 = CapaUtil.zFormatStr.sDecimal(aValores(aDo), CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Impresora.EscribirTexto(Cadena3 & " " & Cadena1)
 
@@ -129,7 +129,7 @@ Partial Public Class SalesReports3
                         ' Hall 0 means the bar, so BARRA fills 5 columns and the table number is
                         ' left blank.
                         If Fila.Salon_Barra = 0 Then
-                            Cadena1 = CapaUtil.zFormatStr.sString("BARRA", 5, CapaUtil.zFormatStr.TipoAlineado.Izdo)
+                            Cadena1 = CapaUtil.zFormatStr.sString("BARRA", 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                             Cadena3 = " "
                         Else
                             Cadena1 = CapaUtil.zFormatStr.sDecimal(Fila.Salon_Barra, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
@@ -140,7 +140,7 @@ Partial Public Class SalesReports3
                     Cadena5 = CapaUtil.zFormatStr.sDecimal(Fila.Forma_Pago, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     ' The payment method number in Cadena5 is followed by its name, laid out in 10
                     ' columns.
-                    Cadena6 = CapaUtil.zFormatStr.sString(PaymentFormNames.FindPaymentMethod(Fila.Forma_Pago), 10, CapaUtil.zFormatStr.TipoAlineado.Izdo)
+                    Cadena6 = CapaUtil.zFormatStr.sString(PaymentFormNames.FindPaymentMethod(Fila.Forma_Pago), 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     Cadena8 = CapaUtil.zFormatStr.sDecimal(Fila.Importe, CapaUtil.zFormatStr.TipoDecimales.EstiloEuroOpcionIntentaDecimales, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     Cadena9 = CapaUtil.zFormatStr.sDecimal(Fila.Empleado, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     If AppConfiguration.UsaSalones() OrElse AppConfiguration.UsaMesas() Then

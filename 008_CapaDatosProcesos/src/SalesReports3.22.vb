@@ -147,13 +147,13 @@ Partial Public Class SalesReports3
             tVars.Ralla = New String("-"c, tVars.Ancho)
 
             If Parametro("ParamNombreEmp") <> "" Then
-                Impresion = CapaUtil.zFormatStr.sString(Parametro("ParamNombreEmp"), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                Impresion = CapaUtil.zFormatStr.sString(Parametro("ParamNombreEmp"), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(Impresion)
-                Impresion = CapaUtil.zFormatStr.sString(Parametro("ParamDireccionEmp"), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                Impresion = CapaUtil.zFormatStr.sString(Parametro("ParamDireccionEmp"), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(Impresion)
-                Impresion = CapaUtil.zFormatStr.sString(Parametro("ParamPoblacionEmp"), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                Impresion = CapaUtil.zFormatStr.sString(Parametro("ParamPoblacionEmp"), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(Impresion)
-                Impresion = CapaUtil.zFormatStr.sString(Parametro("ParamNifEmp"), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                Impresion = CapaUtil.zFormatStr.sString(Parametro("ParamNifEmp"), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(Impresion)
                 Imp.EscribirTexto(" ")
             End If
@@ -253,7 +253,7 @@ Partial Public Class SalesReports3
 
             Imp.EscribirTexto(tVars.Ralla)
 
-            Impresion = CapaUtil.zFormatStr.sString(Traduc(5900), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+            Impresion = CapaUtil.zFormatStr.sString(Traduc(5900), tVars.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             Imp.EscribirTexto(Impresion)
 
         End Sub

@@ -44,13 +44,13 @@ Partial Public Class SalesReports3
             ' The whole company block depends on the name alone. The address, town and tax id
             ' lines still print when they are empty.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                sCadAux1 = zFormatStr.sString(Parametro("ParamNombreEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sCadAux1 = zFormatStr.sString(Parametro("ParamNombreEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Report.EscribirTexto(sCadAux1)
-                sCadAux1 = zFormatStr.sString(Parametro("ParamDireccionEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sCadAux1 = zFormatStr.sString(Parametro("ParamDireccionEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Report.EscribirTexto(sCadAux1)
-                sCadAux1 = zFormatStr.sString(Parametro("ParamPoblacionEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sCadAux1 = zFormatStr.sString(Parametro("ParamPoblacionEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Report.EscribirTexto(sCadAux1)
-                sCadAux1 = zFormatStr.sString(Parametro("ParamNifEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sCadAux1 = zFormatStr.sString(Parametro("ParamNifEmp"), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Report.EscribirTexto(sCadAux1)
                 Report.EscribirTexto(" ")
             End If
@@ -247,7 +247,7 @@ Partial Public Class SalesReports3
 
             Report.EscribirTexto(VarTrabajo.Ralla)
             Report.EscribirTexto(" ")
-            sCadAux1 = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+            sCadAux1 = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             Report.EscribirTexto(sCadAux1)
 
         End Sub

@@ -44,16 +44,16 @@ Partial Public Class SalesReports3
 
             'CABECERA DE PÁGINA
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                sSalon = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), Ur.Ancho, zFormatStr.TipoAlineado.CentroD)
+                sSalon = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), Ur.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(sSalon)
 
-                sSalon = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), Ur.Ancho, zFormatStr.TipoAlineado.CentroD)
+                sSalon = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), Ur.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(sSalon)
 
-                sSalon = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), Ur.Ancho, zFormatStr.TipoAlineado.CentroD)
+                sSalon = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), Ur.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(sSalon)
 
-                sSalon = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), Ur.Ancho, zFormatStr.TipoAlineado.CentroD)
+                sSalon = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), Ur.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(sSalon)
 
                 Imp.EscribirTexto(" ")
@@ -166,7 +166,7 @@ Partial Public Class SalesReports3
                 End If
 
                 sHora = zFormatStr.sFecha(drAnulaciones.Hora_Anulacion, zFormatStr.TipoFecha.zHoraSin_Segundos, Nothing, 5, zFormatStr.TipoAlineado.Izquierda)
-                sTurno = zFormatStr.sDecimal(drAnulaciones.Turno, zFormatStr.TipoDecimales.ConCeros_, 0, True, False, 1, zFormatStr.TipoAlineado.CentroD)
+                sTurno = zFormatStr.sDecimal(drAnulaciones.Turno, zFormatStr.TipoDecimales.ConCeros_, 0, True, False, 1, zFormatStr.TipoAlineado.Centro)
                 sCamarero = zFormatStr.sDecimal(drAnulaciones.Empleado_Anulacion, zFormatStr.TipoDecimales.ConCeros_, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                 sDescripcion = zFormatStr.sString(drAnulaciones.Descripcion, lInicioDes, zFormatStr.TipoAlineado.Izquierda)
                 sImporte = zFormatStr.sDecimal(drAnulaciones.Total_Linea, zFormatStr.TipoDecimales.Comun, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
@@ -177,21 +177,21 @@ Partial Public Class SalesReports3
                 If drAnulaciones.Tipo_Anulacion = 0 And drAnulaciones.Tipo_Comanda = 1 Then sTipoAnt = "LM"
                 If drAnulaciones.Tipo_Anulacion = 1 And drAnulaciones.Tipo_Comanda = 0 Then sTipoAnt = "TB"
                 If drAnulaciones.Tipo_Anulacion = 1 And drAnulaciones.Tipo_Comanda = 1 Then sTipoAnt = "TM"
-                sTipoAnulacion = zFormatStr.sString(sTipoAnt, 2, zFormatStr.TipoAlineado.CentroD)
+                sTipoAnulacion = zFormatStr.sString(sTipoAnt, 2, zFormatStr.TipoAlineado.Centro)
 
                 If drAnulaciones.Enviada_Imp_Aux Then
                     sTipoAnt = "S"
                 Else
                     sTipoAnt = "N"
                 End If
-                sEnviadoAUX = zFormatStr.sString(sTipoAnt, 1, zFormatStr.TipoAlineado.CentroD)
+                sEnviadoAUX = zFormatStr.sString(sTipoAnt, 1, zFormatStr.TipoAlineado.Centro)
 
                 If drAnulaciones.Comprobante_Emitido Then
                     sTipoAnt = "S"
                 Else
                     sTipoAnt = "N"
                 End If
-                sComprobanteEmitido = zFormatStr.sString(sTipoAnt, 1, zFormatStr.TipoAlineado.CentroD)
+                sComprobanteEmitido = zFormatStr.sString(sTipoAnt, 1, zFormatStr.TipoAlineado.Centro)
 
                 Imp.EscribirTexto(sHora & " " & sTurno & " " & sCamarero & " " & sDescripcion & " " & sImporte & " " & sTipoAnulacion & " " & sEnviadoAUX & " " & sComprobanteEmitido)
                 dTotal = dTotal + drAnulaciones.Total_Linea
@@ -223,7 +223,7 @@ Partial Public Class SalesReports3
             Imp.EscribirTexto("LM = " & Traducs.Traducs.Traduc(6650))
 
             Imp.EscribirTexto(" ")
-            sSalon = zFormatStr.sString(Traducs.Traducs.Traduc(5900), Ur.Ancho, zFormatStr.TipoAlineado.CentroD)
+            sSalon = zFormatStr.sString(Traducs.Traducs.Traduc(5900), Ur.Ancho, zFormatStr.TipoAlineado.Centro)
             Imp.EscribirTexto(sSalon)
 
         End Sub

@@ -33,13 +33,13 @@ Partial Public Class SalesReports3
             vt.Ralla = New String("-", vt.Ancho)
 
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                Nombre = sString(Parametro("ParamNombreEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+                Nombre = sString(Parametro("ParamNombreEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 ListadoImpresion.EscribirTexto(Nombre)
-                Nombre = sString(Parametro("ParamDireccionEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+                Nombre = sString(Parametro("ParamDireccionEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 ListadoImpresion.EscribirTexto(Nombre)
-                Nombre = sString(Parametro("ParamPoblacionEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+                Nombre = sString(Parametro("ParamPoblacionEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 ListadoImpresion.EscribirTexto(Nombre)
-                NifCif = sString(Parametro("ParamNifEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+                NifCif = sString(Parametro("ParamNifEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 ListadoImpresion.EscribirTexto(NifCif)
                 ListadoImpresion.EscribirTexto(" ")
             End If
@@ -112,11 +112,11 @@ Partial Public Class SalesReports3
                 ' The shift is shown as "Numerico5-Numerico6", for example "1-2", in a 5-character
                 ' column.
                 Dim strTurno As String = Convert.ToInt32(xLiGeneral.Numerico5) & "-" & Convert.ToInt32(xLiGeneral.Numerico6)
-                linea = sString(strMensaje, numD, CapaUtil.zFormatStr.TipoAlineado.Left)
-                NifCif = sString(strTurno, 5, CapaUtil.zFormatStr.TipoAlineado.Right)
-                cajeros = sDecimal(xLiGeneral.Numerico2, CapaUtil.zFormatStr.TipoDecimales.BaseImp, 3, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Right)
+                linea = sString(strMensaje, numD, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                NifCif = sString(strTurno, 5, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                cajeros = sDecimal(xLiGeneral.Numerico2, CapaUtil.zFormatStr.TipoDecimales.BaseImp, 3, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
-                ImporteCom = sDecimal(xLiGeneral.Numerico1, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Right)
+                ImporteCom = sDecimal(xLiGeneral.Numerico1, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 ListadoImpresion.EscribirTexto(linea & " " & NifCif & " " & cajeros & " " & ImporteCom)
                 ' Numerico2 is totalled at 3 decimals and Numerico1 at 2 decimals, matching how
@@ -126,17 +126,17 @@ Partial Public Class SalesReports3
                 strGrupAct = strGrupOld
             Next
             ListadoImpresion.EscribirTexto(vt.Ralla)
-            linea = sString(Traduc(5986), 20, CapaUtil.zFormatStr.TipoAlineado.Left)
-            NifCif = sDecimal(decImporteTotal, TipoDecimales.BaseImp, 3, True, False, 11, TipoAlineado.Right)
+            linea = sString(Traduc(5986), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            NifCif = sDecimal(decImporteTotal, TipoDecimales.BaseImp, 3, True, False, 11, TipoAlineado.Derecha)
             ListadoImpresion.EscribirTexto(linea & " " & NifCif)
 
-            linea = sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Left)
-            NifCif = sDecimal(decComenTotal, TipoDecimales.ImpPesVol, 2, True, False, 11, TipoAlineado.Right)
+            linea = sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            NifCif = sDecimal(decComenTotal, TipoDecimales.ImpPesVol, 2, True, False, 11, TipoAlineado.Derecha)
             ListadoImpresion.EscribirTexto(linea & " " & NifCif)
 
             ListadoImpresion.EscribirTexto(vt.Ralla)
             ListadoImpresion.EscribirTexto(" ")
-            linea = sString(Traduc(5900), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+            linea = sString(Traduc(5900), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             ListadoImpresion.EscribirTexto(linea)
         End Sub
     End Class
@@ -291,13 +291,13 @@ Partial Public Class SalesReports3
             vt.Ralla = New String("-", vt.Ancho)
 
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                Nombre = sString(Parametro("ParamNombreEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+                Nombre = sString(Parametro("ParamNombreEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 ListadoImpresion.EscribirTexto(Nombre)
-                Nombre = sString(Parametro("ParamDireccionEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+                Nombre = sString(Parametro("ParamDireccionEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 ListadoImpresion.EscribirTexto(Nombre)
-                Nombre = sString(Parametro("ParamPoblacionEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+                Nombre = sString(Parametro("ParamPoblacionEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 ListadoImpresion.EscribirTexto(Nombre)
-                NifCif = sString(Parametro("ParamNifEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+                NifCif = sString(Parametro("ParamNifEmp"), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 ListadoImpresion.EscribirTexto(NifCif)
                 ListadoImpresion.EscribirTexto(" ")
             End If
@@ -349,9 +349,9 @@ Partial Public Class SalesReports3
             Dim decMedia As Decimal = 0
             ' Rows print in Numerico2 order, not in insertion order.
             For Each xLiDepPlus In DeparPlus_dt.Select("", "Numerico2")
-                linea = sString(xLiDepPlus.Cadena2, 5, CapaUtil.zFormatStr.TipoAlineado.Left)
-                cajeros = sInteger(xLiDepPlus.NumericoInt1, True, 5, CapaUtil.zFormatStr.TipoAlineado.Right)
-                Dim ImporteCom As String = sDecimal(xLiDepPlus.Numerico1, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Right)
+                linea = sString(xLiDepPlus.Cadena2, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                cajeros = sInteger(xLiDepPlus.NumericoInt1, True, 5, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Dim ImporteCom As String = sDecimal(xLiDepPlus.Numerico1, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 ' The average ticket is amount divided by tickets, for example 150.00 / 6 = 25.00.
                 ' A slot with no tickets prints 0 instead of dividing by zero.
@@ -361,24 +361,24 @@ Partial Public Class SalesReports3
                     decMedia = 0
                 End If
 
-                Dim decMediaCom As String = sDecimal(decMedia, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Right)
+                Dim decMediaCom As String = sDecimal(decMedia, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 ListadoImpresion.EscribirTexto(linea & " " & cajeros & " " & ImporteCom & " " & decMediaCom)
                 ' This total adds up ticket counts, not amounts.
                 decImporteTotal = decImporteTotal + xLiDepPlus.NumericoInt1
                 decComenTotal = decComenTotal + xLiDepPlus.Numerico1
             Next
             ListadoImpresion.EscribirTexto(vt.Ralla)
-            linea = sString(Traduc(6241), 20, CapaUtil.zFormatStr.TipoAlineado.Left)
-            NifCif = sDecimal(decImporteTotal, TipoDecimales.BaseImp, 3, True, False, 11, TipoAlineado.Right)
+            linea = sString(Traduc(6241), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            NifCif = sDecimal(decImporteTotal, TipoDecimales.BaseImp, 3, True, False, 11, TipoAlineado.Derecha)
             ListadoImpresion.EscribirTexto(linea & " " & NifCif)
 
-            linea = sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Left)
-            NifCif = sDecimal(decComenTotal, TipoDecimales.ImpPesVol, 2, True, False, 11, TipoAlineado.Right)
+            linea = sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            NifCif = sDecimal(decComenTotal, TipoDecimales.ImpPesVol, 2, True, False, 11, TipoAlineado.Derecha)
             ListadoImpresion.EscribirTexto(linea & " " & NifCif)
 
             ListadoImpresion.EscribirTexto(vt.Ralla)
             ListadoImpresion.EscribirTexto(" ")
-            linea = sString(Traduc(5900), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Center)
+            linea = sString(Traduc(5900), vt.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             ListadoImpresion.EscribirTexto(linea)
         End Sub
     End Class

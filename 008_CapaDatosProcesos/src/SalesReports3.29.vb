@@ -59,16 +59,16 @@ Partial Public Class SalesReports3
             ' The whole company header depends on the name alone; address, town and tax id are
             ' printed even when they are empty.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                sTxt = sString(Parametro("ParamNombreEmp"), vars.Ancho, TipoAlineado.Centrado)
+                sTxt = sString(Parametro("ParamNombreEmp"), vars.Ancho, TipoAlineado.Centro)
                 impresion.EscribirTexto(sTxt)
 
-                sTxt = sString(Parametro("ParamDireccionEmp"), vars.Ancho, TipoAlineado.Centrado)
+                sTxt = sString(Parametro("ParamDireccionEmp"), vars.Ancho, TipoAlineado.Centro)
                 impresion.EscribirTexto(sTxt)
 
-                sTxt = sString(Parametro("ParamPoblacionEmp"), vars.Ancho, TipoAlineado.Centrado)
+                sTxt = sString(Parametro("ParamPoblacionEmp"), vars.Ancho, TipoAlineado.Centro)
                 impresion.EscribirTexto(sTxt)
 
-                sTxt = sString(Parametro("ParamNifEmp"), vars.Ancho, TipoAlineado.Centrado)
+                sTxt = sString(Parametro("ParamNifEmp"), vars.Ancho, TipoAlineado.Centro)
                 impresion.EscribirTexto(sTxt)
 
                 impresion.EscribirTexto(" ")
@@ -139,11 +139,11 @@ Partial Public Class SalesReports3
                             If NIT > 0 And NIT <> Dr.NumericoInt1 Then
                                 impresion.EscribirTexto(vars.Ralla)
 
-                                sTxt = sString(Traduc(6118) & aayk, 40, TipoAlineado.Centrado)
+                                sTxt = sString(Traduc(6118) & aayk, 40, TipoAlineado.Centro)
                                 impresion.EscribirTexto(sTxt)
                                 impresion.EscribirTexto(" ")
 
-                                sTxt2 = sString("    % " & aayl & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & aayk, 40, TipoAlineado.Centrado)
+                                sTxt2 = sString("    % " & aayl & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & aayk, 40, TipoAlineado.Centro)
                                 impresion.EscribirTexto(sTxt2)
 
                                 ' The filter uses NIT, the finished series, not the series of the
@@ -215,10 +215,10 @@ Partial Public Class SalesReports3
 
                     impresion.EscribirTexto(vars.Ralla)
 
-                    sTxt = sString(Traduc(6118) & aayk, 40, TipoAlineado.Centrado)
+                    sTxt = sString(Traduc(6118) & aayk, 40, TipoAlineado.Centro)
                     impresion.EscribirTexto(sTxt)
                     impresion.EscribirTexto(" ")
-                    sTxt2 = sString("    % " & aayl & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & aayk, 40, TipoAlineado.Centrado)
+                    sTxt2 = sString("    % " & aayl & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & aayk, 40, TipoAlineado.Centro)
                     impresion.EscribirTexto(sTxt2)
 
                     For Each DrDesg As DsInformes.IvaRow In azfd.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
@@ -321,7 +321,7 @@ Partial Public Class SalesReports3
 
             Next
 
-            sTxt = sString(Traduc(5900), vars.Ancho, TipoAlineado.Centrado)
+            sTxt = sString(Traduc(5900), vars.Ancho, TipoAlineado.Centro)
             impresion.EscribirTexto(sTxt)
 
 

@@ -37,16 +37,16 @@ Partial Public Class SalesReports3
             ' Address, town and tax id print whenever the name is set, even if they are empty.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNombreEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNombreEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamDireccionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamDireccionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamPoblacionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamPoblacionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNifEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNifEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
                 Impresora.EscribirTexto(" ")
@@ -190,7 +190,7 @@ Partial Public Class SalesReports3
             ' The closing line is centered over the full width.
             ConceptoFormateado = zFormatStr.sString(Traducs.Traducs.Traduc(5900),
                                                              DatosImpresion.Ancho,
-                                                             zFormatStr.TipoAlineado.Centrado)
+                                                             zFormatStr.TipoAlineado.Centro)
 
             Impresora.EscribirTexto(ConceptoFormateado)
         End Sub

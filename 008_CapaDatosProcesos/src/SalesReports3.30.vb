@@ -214,13 +214,13 @@ Partial Public Class SalesReports3
             VarTrabajo.Ralla = New String("-"c, VarTrabajo.Ancho)
 
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                ErEscritura = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                ErEscritura = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Zimpresora.EscribirTexto(ErEscritura)
-                ErEscritura = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                ErEscritura = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Zimpresora.EscribirTexto(ErEscritura)
-                ErEscritura = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                ErEscritura = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Zimpresora.EscribirTexto(ErEscritura)
-                ErEscritura = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                ErEscritura = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Zimpresora.EscribirTexto(ErEscritura)
                 Zimpresora.EscribirTexto(" ")
             End If
@@ -358,7 +358,7 @@ Partial Public Class SalesReports3
                 Zimpresora.EscribirTexto(Traduc(3777).ToUpper & "     " & ErEscritura & " " & ErEscritura1 & " " & ErEscrituraBase)
                 Zimpresora.EscribirTexto(VarTrabajo.Ralla)
 
-                ErEscritura = zFormatStr.sString(Traduc(6118) & NombreImpuesto, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                ErEscritura = zFormatStr.sString(Traduc(6118) & NombreImpuesto, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 Zimpresora.EscribirTexto(ErEscritura)
                 Zimpresora.EscribirTexto(" ")
                 '611111 112,240.00 12,240.00
@@ -378,7 +378,7 @@ Partial Public Class SalesReports3
                 Zimpresora.EscribirTexto(VarTrabajo.Ralla)
                 Zimpresora.EscribirTexto(" ")
             Next
-            ErEscritura = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+            ErEscritura = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             Zimpresora.EscribirTexto(ErEscritura)
         End Sub
     End Class

@@ -54,13 +54,13 @@ Partial Public Class SalesReports3
             pVar.Ralla = New String("-"c, pVar.Ancho)
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
                 'Aqui van las empresas
-                StrAux = sString(CStr(Parametro("ParamNombreEmp")), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                StrAux = sString(CStr(Parametro("ParamNombreEmp")), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 pImpreso.EscribirTexto(StrAux)
-                StrAux = sString(CStr(Parametro("ParamDireccionEmp")), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                StrAux = sString(CStr(Parametro("ParamDireccionEmp")), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 pImpreso.EscribirTexto(StrAux)
-                StrAux = sString(CStr(Parametro("ParamPoblacionEmp")), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                StrAux = sString(CStr(Parametro("ParamPoblacionEmp")), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 pImpreso.EscribirTexto(StrAux)
-                StrAux = sString(CStr(Parametro("ParamNifEmp")), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                StrAux = sString(CStr(Parametro("ParamNifEmp")), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 pImpreso.EscribirTexto(StrAux)
                 pImpreso.EscribirTexto(" ")
             End If
@@ -211,7 +211,7 @@ Partial Public Class SalesReports3
                 pImpreso.EscribirTexto(pVar.Ralla)
             End If
 
-            StrAux = sString(Traduc(5900), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+            StrAux = sString(Traduc(5900), pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             pImpreso.EscribirTexto(StrAux)
         End Sub
 

@@ -41,13 +41,13 @@ Partial Public Class SalesReports3
       ' name skips all four lines and the blank line.
       If CStr(Parametro("ParamNombreEmp")) <> "" Then
 
-        Cad = sString(CStr(Parametro("ParamNombreEmp")), trabajo.Ancho, TipoAlineado.Centrado)
+        Cad = sString(CStr(Parametro("ParamNombreEmp")), trabajo.Ancho, TipoAlineado.Centro)
         impresion.EscribirTexto(Cad)
-        Cad = sString(CStr(Parametro("ParamDireccionEmp")), trabajo.Ancho, TipoAlineado.Centrado)
+        Cad = sString(CStr(Parametro("ParamDireccionEmp")), trabajo.Ancho, TipoAlineado.Centro)
         impresion.EscribirTexto(Cad)
-        Cad = sString(CStr(Parametro("ParamPoblacionEmp")), trabajo.Ancho, TipoAlineado.Centrado)
+        Cad = sString(CStr(Parametro("ParamPoblacionEmp")), trabajo.Ancho, TipoAlineado.Centro)
         impresion.EscribirTexto(Cad)
-        Cad = sString(CStr(Parametro("ParamNifEmp")), trabajo.Ancho, TipoAlineado.Centrado)
+        Cad = sString(CStr(Parametro("ParamNifEmp")), trabajo.Ancho, TipoAlineado.Centro)
         impresion.EscribirTexto(Cad)
         impresion.EscribirTexto(" ")
 
@@ -176,7 +176,7 @@ Partial Public Class SalesReports3
       impresion.EscribirTexto(trabajo.Ralla)
       impresion.EscribirTexto(" ")
 
-      Cad = sString(Traduc(5900), trabajo.Ancho, TipoAlineado.Centrado)
+      Cad = sString(Traduc(5900), trabajo.Ancho, TipoAlineado.Centro)
       impresion.EscribirTexto(Cad)
 
     End Sub

@@ -35,16 +35,16 @@ Partial Public Class SalesReports3
 
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
 
-                a_imprimir = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), varP.Ancho, zFormatStr.TipoAlineado.Centrado)
+                a_imprimir = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), varP.Ancho, zFormatStr.TipoAlineado.Centro)
                 iRep.EscribirTexto(a_imprimir)
 
-                a_imprimir = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), varP.Ancho, zFormatStr.TipoAlineado.Centrado)
+                a_imprimir = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), varP.Ancho, zFormatStr.TipoAlineado.Centro)
                 iRep.EscribirTexto(a_imprimir)
 
-                a_imprimir = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), varP.Ancho, zFormatStr.TipoAlineado.Centrado)
+                a_imprimir = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), varP.Ancho, zFormatStr.TipoAlineado.Centro)
                 iRep.EscribirTexto(a_imprimir)
 
-                a_imprimir = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), varP.Ancho, zFormatStr.TipoAlineado.Centrado)
+                a_imprimir = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), varP.Ancho, zFormatStr.TipoAlineado.Centro)
                 iRep.EscribirTexto(a_imprimir)
 
                 iRep.EscribirTexto(" ")
@@ -187,7 +187,7 @@ Partial Public Class SalesReports3
 
             iRep.EscribirTexto(varP.Ralla)
 
-            a_imprimir = zFormatStr.sString(Traducs.Traduc(5900), varP.Ancho, zFormatStr.TipoAlineado.Centrado)
+            a_imprimir = zFormatStr.sString(Traducs.Traduc(5900), varP.Ancho, zFormatStr.TipoAlineado.Centro)
             iRep.EscribirTexto(a_imprimir)
 
         End Sub

@@ -49,13 +49,13 @@ Partial Public Class SalesReports3
             Vt.Ralla = New String("-"c, Vt.Ancho)
 
             If Me.Parametro("ParamNombreEmp") <> "" Then
-                Margen = zFormatStr.sString(Me.Parametro("ParamNombreEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Margen = zFormatStr.sString(Me.Parametro("ParamNombreEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Img.EscribirTexto(Margen)
-                Margen = zFormatStr.sString(Me.Parametro("ParamDireccionEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Margen = zFormatStr.sString(Me.Parametro("ParamDireccionEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Img.EscribirTexto(Margen)
-                Margen = zFormatStr.sString(Me.Parametro("ParamPoblacionEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Margen = zFormatStr.sString(Me.Parametro("ParamPoblacionEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Img.EscribirTexto(Margen)
-                Margen = zFormatStr.sString(Me.Parametro("ParamNifEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Margen = zFormatStr.sString(Me.Parametro("ParamNifEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Img.EscribirTexto(Margen)
                 Img.EscribirTexto(" ")
             End If
@@ -171,7 +171,7 @@ Partial Public Class SalesReports3
                 Img.EscribirTexto(Vt.Ralla)
 
                 ' CABECERA IVA
-                Nombre_Terminal = zFormatStr.sString(Traduc(6121) & pbTipo, Vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Nombre_Terminal = zFormatStr.sString(Traduc(6121) & pbTipo, Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Img.EscribirTexto(Nombre_Terminal)
                 Img.EscribirTexto(" ")
                 Nombre_Terminal = "% " & pbTipoIva & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & pbTipo
@@ -190,7 +190,7 @@ Partial Public Class SalesReports3
                 Img.EscribirTexto(Vt.Ralla)
 
                 ' CABECERA FORMAS DE PAGO
-                Nombre_Terminal = zFormatStr.sString(Traduc(6125), Vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Nombre_Terminal = zFormatStr.sString(Traduc(6125), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Img.EscribirTexto(Nombre_Terminal)
                 Img.EscribirTexto(" ")
                 Nombre_Terminal = Traduc(5251) & "           " & Traduc(6126) & "    " & Traduc(3370)
@@ -231,7 +231,7 @@ Partial Public Class SalesReports3
             Next iterminal
 
 
-            Nombre_Terminal = zFormatStr.sString(Traduc(5900), Vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+            Nombre_Terminal = zFormatStr.sString(Traduc(5900), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Img.EscribirTexto(Nombre_Terminal)
         End Sub
     End Class

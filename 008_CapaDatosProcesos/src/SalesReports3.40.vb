@@ -41,13 +41,13 @@ Partial Public Class SalesReports3
             trabajo.Ralla = New String("-"c, trabajo.Ancho)
 
             If Parametro("ParamNombreEmp") <> "" Then
-                datosEscribir = sString(Parametro("ParamNombreEmp"), trabajo.Ancho, TipoAlineado.Centrado)
+                datosEscribir = sString(Parametro("ParamNombreEmp"), trabajo.Ancho, TipoAlineado.Centro)
                 impresora.EscribirTexto(datosEscribir)
-                datosEscribir = sString(Parametro("ParamDireccionEmp"), trabajo.Ancho, TipoAlineado.Centrado)
+                datosEscribir = sString(Parametro("ParamDireccionEmp"), trabajo.Ancho, TipoAlineado.Centro)
                 impresora.EscribirTexto(datosEscribir)
-                datosEscribir = sString(Parametro("ParamPoblacionEmp"), trabajo.Ancho, TipoAlineado.Centrado)
+                datosEscribir = sString(Parametro("ParamPoblacionEmp"), trabajo.Ancho, TipoAlineado.Centro)
                 impresora.EscribirTexto(datosEscribir)
-                datosEscribir = sString(Parametro("ParamNifEmp"), trabajo.Ancho, TipoAlineado.Centrado)
+                datosEscribir = sString(Parametro("ParamNifEmp"), trabajo.Ancho, TipoAlineado.Centro)
                 impresora.EscribirTexto(datosEscribir)
                 impresora.EscribirTexto(" ")
             End If
@@ -254,7 +254,7 @@ Partial Public Class SalesReports3
             impresora.EscribirTexto(trabajo.Ralla)
 
             impresora.EscribirTexto(" ")
-            datosEscribir = sString(Traduc(5900), trabajo.Ancho, TipoAlineado.Centrado)
+            datosEscribir = sString(Traduc(5900), trabajo.Ancho, TipoAlineado.Centro)
             impresora.EscribirTexto(datosEscribir)
 
         End Sub

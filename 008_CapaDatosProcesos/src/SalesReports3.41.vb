@@ -46,16 +46,16 @@ Partial Public Class SalesReports3
             ' address, town and tax id lines are written even if empty, followed by a blank line.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNombreEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNombreEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamDireccionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamDireccionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamPoblacionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamPoblacionEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
-                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNifEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centrado)
+                TextoDatoEnImpresora = zFormatStr.sString(Parametro("ParamNifEmp"), DatosImpresion.Ancho, zFormatStr.TipoAlineado.Centro)
                 Impresora.EscribirTexto(TextoDatoEnImpresora)
 
                 Impresora.EscribirTexto(" ")
@@ -203,7 +203,7 @@ Partial Public Class SalesReports3
 
             Descripcion = zFormatStr.sString(Traducs.Traducs.Traduc(5900),
                                              DatosImpresion.Ancho,
-                                             zFormatStr.TipoAlineado.Centrado)
+                                             zFormatStr.TipoAlineado.Centro)
 
             Impresora.EscribirTexto(Descripcion)
 

@@ -371,19 +371,19 @@ Partial Public Class SalesReports3
 
             If Not CType(Me.Parametro("ParamNombreEmp"), String) = "" Then
 
-                Texto = zFormatStr.sString(CType(Me.Parametro("ParamNombreEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.AEnun_Centrar)
+                Texto = zFormatStr.sString(CType(Me.Parametro("ParamNombreEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Print.EscribirTexto(Texto)
 
 
-                Texto = zFormatStr.sString(CType(Me.Parametro("ParamDireccionEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.AEnun_Centrar)
+                Texto = zFormatStr.sString(CType(Me.Parametro("ParamDireccionEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Print.EscribirTexto(Texto)
 
 
-                Texto = zFormatStr.sString(CType(Me.Parametro("ParamPoblacionEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.AEnun_Centrar)
+                Texto = zFormatStr.sString(CType(Me.Parametro("ParamPoblacionEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Print.EscribirTexto(Texto)
 
 
-                Texto = zFormatStr.sString(CType(Me.Parametro("ParamNifEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.AEnun_Centrar)
+                Texto = zFormatStr.sString(CType(Me.Parametro("ParamNifEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Print.EscribirTexto(Texto)
 
                 Print.EscribirTexto(" ")
@@ -478,8 +478,8 @@ Partial Public Class SalesReports3
             For Each Rowdep In TablaDeparPlus.Select("", "Numerico3,NumericoInt1")
                 If MiLetra = 0 Then
                     Print.EscribirTexto(vt.Ralla)
-                    Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, True, False, 6, zFormatStr.TipoAlineado.AEnun_Izquierda)
-                    Texto1 = zFormatStr.sString(Rowdep.Cadena2, 23, zFormatStr.TipoAlineado.AEnun_Izquierda)
+                    Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
+                    Texto1 = zFormatStr.sString(Rowdep.Cadena2, 23, zFormatStr.TipoAlineado.Izquierda)
                     Print.EscribirTexto(Texto & " " & Texto1)
                     Print.EscribirTexto(vt.Ralla)
 
@@ -490,22 +490,22 @@ Partial Public Class SalesReports3
                 If MiLetra <> 0 And MiLetra <> Rowdep.Numerico3 Then
 
                     Print.EscribirTexto(" ")
-                    Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.AEnun_Izquierda)
+                    Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
 
-                    Texto3 = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.AEnun_Derecha)
+                    Texto3 = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
 
                     Print.EscribirTexto(Texto2 & " " & Texto3)
 
-                    Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.AEnun_Izquierda)
+                    Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
 
-                    Texto3 = zFormatStr.sDecimal(TotImportes, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 11, zFormatStr.TipoAlineado.AEnun_Derecha)
+                    Texto3 = zFormatStr.sDecimal(TotImportes, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     Print.EscribirTexto(Texto2 & " " & Texto3)
 
                     TotUnidades = 0
                     TotImportes = 0
                     Print.EscribirTexto(vt.Ralla)
-                    Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, True, False, 3, zFormatStr.TipoAlineado.AEnun_Izquierda)
-                    Texto1 = zFormatStr.sString(Rowdep.Cadena2, 23, zFormatStr.TipoAlineado.AEnun_Izquierda)
+                    Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
+                    Texto1 = zFormatStr.sString(Rowdep.Cadena2, 23, zFormatStr.TipoAlineado.Izquierda)
                     Print.EscribirTexto(Texto & " " & Texto1)
                     Print.EscribirTexto(vt.Ralla)
                 End If
@@ -513,11 +513,11 @@ Partial Public Class SalesReports3
 
                 'Empezamos con el detalle:
 
-                Texto = zFormatStr.sString(Rowdep.Cadena1, ancTexto, zFormatStr.TipoAlineado.AEnun_Izquierda)
-                Texto1 = zFormatStr.sDecimal(Rowdep.Numerico1, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 9, zFormatStr.TipoAlineado.AEnun_Derecha)
-                Texto2 = zFormatStr.sDecimal(Rowdep.Numerico2, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.AEnun_Derecha)
+                Texto = zFormatStr.sString(Rowdep.Cadena1, ancTexto, zFormatStr.TipoAlineado.Izquierda)
+                Texto1 = zFormatStr.sDecimal(Rowdep.Numerico1, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                Texto2 = zFormatStr.sDecimal(Rowdep.Numerico2, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 
-                Texto3 = zFormatStr.sDecimal(Rowdep.NumericoInt1, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, False, False, 3, zFormatStr.TipoAlineado.AEnun_Derecha)
+                Texto3 = zFormatStr.sDecimal(Rowdep.NumericoInt1, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, False, False, 3, zFormatStr.TipoAlineado.Derecha)
                 Print.EscribirTexto(Texto3 & " " & Texto & " " & Texto1 & " " & Texto2)
 
                 TotUnidades = TotUnidades + Rowdep.Numerico1
@@ -534,29 +534,29 @@ Partial Public Class SalesReports3
 
 
                 Print.EscribirTexto(" ")
-                Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.AEnun_Izquierda)
+                Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
 
-                Texto3 = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.AEnun_Derecha)
+                Texto3 = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Print.EscribirTexto(Texto2 & " " & Texto3)
-                Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.AEnun_Izquierda)
+                Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
 
-                Texto3 = zFormatStr.sDecimal(TotImportes, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 11, zFormatStr.TipoAlineado.AEnun_Derecha)
+                Texto3 = zFormatStr.sDecimal(TotImportes, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Print.EscribirTexto(Texto2 & " " & Texto3)
 
             End If
 
             Print.EscribirTexto(vt.Ralla)
             Print.EscribirTexto(" ")
-            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5987), vt.Ancho, zFormatStr.TipoAlineado.AEnun_Centrar)
+            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5987), vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Print.EscribirTexto(Texto)
-            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5988), vt.Ancho, zFormatStr.TipoAlineado.AEnun_Centrar)
+            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5988), vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Print.EscribirTexto(Texto)
 
-            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & Me.FechaImpresion, vt.Ancho, zFormatStr.TipoAlineado.AEnun_Centrar)
+            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & Me.FechaImpresion, vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Print.EscribirTexto(Texto)
 
             Print.EscribirTexto(" ")
-            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5900), vt.Ancho, zFormatStr.TipoAlineado.AEnun_Centrar)
+            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5900), vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Print.EscribirTexto(Texto)
 
         End Sub

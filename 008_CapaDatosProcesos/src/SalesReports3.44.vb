@@ -38,16 +38,16 @@ Partial Public Class SalesReports3
 
                 ' The company block only prints when a company name is set. Address, town and tax
                 ' ID print even when blank.
-                Str_Registro = zFormatStr.sString(Parametro("ParamNombreEmp"), Vt.Ancho, zFormatStr.TipoAlineado.cCentro)
+                Str_Registro = zFormatStr.sString(Parametro("ParamNombreEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Ipg.EscribirTexto(Str_Registro)
 
-                Str_Registro = zFormatStr.sString(Parametro("ParamDireccionEmp"), Vt.Ancho, zFormatStr.TipoAlineado.cCentro)
+                Str_Registro = zFormatStr.sString(Parametro("ParamDireccionEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Ipg.EscribirTexto(Str_Registro)
 
-                Str_Registro = zFormatStr.sString(Parametro("ParamPoblacionEmp"), Vt.Ancho, zFormatStr.TipoAlineado.cCentro)
+                Str_Registro = zFormatStr.sString(Parametro("ParamPoblacionEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Ipg.EscribirTexto(Str_Registro)
 
-                Str_Registro = zFormatStr.sString(Parametro("ParamNifEmp"), Vt.Ancho, zFormatStr.TipoAlineado.cCentro)
+                Str_Registro = zFormatStr.sString(Parametro("ParamNifEmp"), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Ipg.EscribirTexto(Str_Registro)
 
                 Ipg.EscribirTexto(" ")
@@ -122,8 +122,8 @@ Partial Public Class SalesReports3
 
                 If Term_Ant = 0 Then
                     Ipg.EscribirTexto(Vt.Ralla)
-                    Cadena = zFormatStr.sDecimal(Linea.NumericoInt1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.cIzquierda)
-                    Cadena2 = zFormatStr.sString(Linea.Cadena2, 30, zFormatStr.TipoAlineado.cIzquierda)
+                    Cadena = zFormatStr.sDecimal(Linea.NumericoInt1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena2 = zFormatStr.sString(Linea.Cadena2, 30, zFormatStr.TipoAlineado.Izquierda)
                     Ipg.EscribirTexto(Cadena & " " & Cadena2)
                     Ipg.EscribirTexto(Vt.Ralla)
                     Ipg.EscribirTexto(Desc1 & "  " & Traducs.Traducs.Traduc(3370).ToUpper & " " & Traducs.Traducs.Traduc(4636).ToUpper & " " & Traducs.Traducs.Traduc(6585)) 'Uds.   BI        IVA          Total"
@@ -137,18 +137,18 @@ Partial Public Class SalesReports3
                 If Term_Ant <> 0 And Term_Ant <> Linea.NumericoInt1 Then
                     '--- SUBTOTALES ----
                     Ipg.EscribirTexto(Vt.Ralla)
-                    Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.cIzquierda)
-                    Cadena2 = zFormatStr.sDecimal(CR_Ant, zFormatStr.TipoDecimales.cDecimos, 3, True, False, 11, zFormatStr.TipoAlineado.cDerecha)
+                    Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena2 = zFormatStr.sDecimal(CR_Ant, zFormatStr.TipoDecimales.cDecimos, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     Ipg.EscribirTexto(Cadena1 & " " & Cadena2)
 
-                    Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(6587), 20, zFormatStr.TipoAlineado.cIzquierda)
-                    Cadena2 = zFormatStr.sDecimal(CP_Ant, zFormatStr.TipoDecimales.cLibre, 2, True, False, 11, zFormatStr.TipoAlineado.cDerecha)
+                    Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(6587), 20, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena2 = zFormatStr.sDecimal(CP_Ant, zFormatStr.TipoDecimales.cLibre, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     Ipg.EscribirTexto(Cadena1 & " " & Cadena2)
                     Ipg.EscribirTexto(Vt.Ralla)
 
                     'Cambia de Terminal.
-                    Cadena = zFormatStr.sDecimal(Linea.NumericoInt1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.cIzquierda)
-                    Cadena2 = zFormatStr.sString(Linea.Cadena2, 30, zFormatStr.TipoAlineado.cIzquierda)
+                    Cadena = zFormatStr.sDecimal(Linea.NumericoInt1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena2 = zFormatStr.sString(Linea.Cadena2, 30, zFormatStr.TipoAlineado.Izquierda)
                     Ipg.EscribirTexto(Cadena & " " & Cadena2)
                     Ipg.EscribirTexto(Vt.Ralla)
                     Ipg.EscribirTexto(Desc1 & "  " & Traducs.Traducs.Traduc(3370).ToUpper & " " & Traducs.Traducs.Traduc(4636).ToUpper & " " & Traducs.Traducs.Traduc(6585)) 'Uds.   BI        IVA          Total"
@@ -158,15 +158,15 @@ Partial Public Class SalesReports3
                 End If
 
                 If Listado_incluidos_en_ticket = 1 Then
-                    Cadena = zFormatStr.sDecimal(Linea.Numerico1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, mAncho_Descrip, zFormatStr.TipoAlineado.cIzquierda)
+                    Cadena = zFormatStr.sDecimal(Linea.Numerico1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, mAncho_Descrip, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 If Listado_incluidos_en_ticket = 2 Then
-                    Cadena = zFormatStr.sString(Linea.Cadena1, mAncho_Descrip, zFormatStr.TipoAlineado.cIzquierda)
+                    Cadena = zFormatStr.sString(Linea.Cadena1, mAncho_Descrip, zFormatStr.TipoAlineado.Izquierda)
                 End If
 
-                Cadena1 = zFormatStr.sDecimal(Linea.Numerico2, zFormatStr.TipoDecimales.cLibre, 2, True, False, 8, zFormatStr.TipoAlineado.cDerecha)
-                Cadena2 = zFormatStr.sDecimal(Linea.Numerico3, zFormatStr.TipoDecimales.cDosDecimales, 2, True, False, 5, zFormatStr.TipoAlineado.cDerecha)
-                Str_Registro = zFormatStr.sDecimal(Linea.Numerico4, zFormatStr.TipoDecimales.cLibre, 2, True, False, 8, zFormatStr.TipoAlineado.cDerecha)
+                Cadena1 = zFormatStr.sDecimal(Linea.Numerico2, zFormatStr.TipoDecimales.cLibre, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = zFormatStr.sDecimal(Linea.Numerico3, zFormatStr.TipoDecimales.cDosDecimales, 2, True, False, 5, zFormatStr.TipoAlineado.Derecha)
+                Str_Registro = zFormatStr.sDecimal(Linea.Numerico4, zFormatStr.TipoDecimales.cLibre, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
 
                 Ipg.EscribirTexto(Cadena & " " & Cadena1 & " " & Cadena2 & " " & Str_Registro)
 
@@ -182,19 +182,19 @@ Partial Public Class SalesReports3
             ' prints none.
             If Term_Ant > 0 Then
                 Ipg.EscribirTexto(Vt.Ralla)
-                Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.cIzquierda)
-                Cadena2 = zFormatStr.sDecimal(CR_Ant, zFormatStr.TipoDecimales.cDecimos, 3, True, False, 11, zFormatStr.TipoAlineado.cDerecha)
+                Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
+                Cadena2 = zFormatStr.sDecimal(CR_Ant, zFormatStr.TipoDecimales.cDecimos, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Ipg.EscribirTexto(Cadena1 & " " & Cadena2)
 
-                Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(6587), 20, zFormatStr.TipoAlineado.cIzquierda)
-                Cadena2 = zFormatStr.sDecimal(CP_Ant, zFormatStr.TipoDecimales.cLibre, 2, True, False, 11, zFormatStr.TipoAlineado.cDerecha)
+                Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(6587), 20, zFormatStr.TipoAlineado.Izquierda)
+                Cadena2 = zFormatStr.sDecimal(CP_Ant, zFormatStr.TipoDecimales.cLibre, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Ipg.EscribirTexto(Cadena1 & " " & Cadena2)
             End If
 
             Ipg.EscribirTexto(Vt.Ralla)
             Ipg.EscribirTexto(" ")
             '--  FIN Titulo del Informe. --
-            Cadena = zFormatStr.sString(Traducs.Traducs.Traduc(5900), Vt.Ancho, zFormatStr.TipoAlineado.cCentro)
+            Cadena = zFormatStr.sString(Traducs.Traducs.Traduc(5900), Vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Ipg.EscribirTexto(Cadena)
 
         End Sub

@@ -376,13 +376,13 @@ Partial Public Class SalesReports3
 
             ' The company block is printed only when a company name is set.
             If Not (CStr(Me.Parametro("ParamNombreEmp")) = "") Then
-                aa = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamNombreEmp")), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                aa = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamNombreEmp")), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 impresion.EscribirTexto(aa)
-                aa = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamDireccionEmp")), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                aa = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamDireccionEmp")), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 impresion.EscribirTexto(aa)
-                aa = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamPoblacionEmp")), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                aa = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamPoblacionEmp")), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 impresion.EscribirTexto(aa)
-                aa = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamNifEmp")), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+                aa = CapaUtil.zFormatStr.sString(CStr(Me.Parametro("ParamNifEmp")), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 impresion.EscribirTexto(aa)
                 impresion.EscribirTexto(" ")
             End If
@@ -457,7 +457,7 @@ Partial Public Class SalesReports3
 
             impresion.EscribirTexto(bCad1 & "       " & bCad2 & " " & bCad3)
             impresion.EscribirTexto(Tv.Ralla)
-            impresion.EscribirTexto(CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6121) & TaxName, Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado))
+            impresion.EscribirTexto(CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6121) & TaxName, Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
             impresion.EscribirTexto(" ")
             impresion.EscribirTexto("% " & TaxRateName & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & TaxName)
             ' Prints one line per distinct rate from the overall summary, with the rate formatted
@@ -477,7 +477,7 @@ Partial Public Class SalesReports3
             impresion.EscribirTexto(" ")
             impresion.EscribirTexto(" ")
 
-            bCad1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5900), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centrado)
+            bCad1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5900), Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             impresion.EscribirTexto(bCad1)
         End Sub
 

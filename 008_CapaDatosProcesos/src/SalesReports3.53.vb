@@ -103,7 +103,7 @@ Partial Public Class SalesReports3
             For aDo As Integer = 0 To Puntero
                 ' Within one terminal, documents print by date, then series, then number.
                 For Each Fila In Dt_DocumentosCabecera.Select("Terminal =" & aValores(aDo), "Fecha,Serie,Numero")
-                    Cadena1 = CapaUtil.zFormatStr.sString(Fila.Numero_Documento, 18, CapaUtil.zFormatStr.TipoAlineado.Izdo)
+                    Cadena1 = CapaUtil.zFormatStr.sString(Fila.Numero_Documento, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha, CapaUtil.zFormatStr.TipoFecha.Corta, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     ' The printed total includes the tip.
                     Cadena3 = CapaUtil.zFormatStr.sDecimal(Fila.Total_Con_Propina, CapaUtil.zFormatStr.TipoDecimales.EstiloEuroOpcionIntentaDecimales, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
@@ -116,7 +116,7 @@ Partial Public Class SalesReports3
                         Texto = Convert.ToInt32(Fila.Numero_Documento_Abonado)
                         Texto = Texto.PadLeft(8, "0"c)
                         Texto = Fila.Serie_Documento_Abonado.Trim & Texto
-                        Cadena1 = CapaUtil.zFormatStr.sString(Texto, 18, CapaUtil.zFormatStr.TipoAlineado.Izdo)
+                        Cadena1 = CapaUtil.zFormatStr.sString(Texto, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                         Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha_Documento_Abonado, CapaUtil.zFormatStr.TipoFecha.Corta, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                         Impresora.EscribirTexto("Docum. Original " & Cadena1 & " " & Cadena2)
                     End If
@@ -127,7 +127,7 @@ Partial Public Class SalesReports3
                         Texto = Convert.ToInt32(Fila.Numero_Documento_Abono)
                         Texto = Texto.PadLeft(8, "0"c)
                         Texto = Fila.Serie_Documento_Abono.Trim & Texto
-                        Cadena1 = CapaUtil.zFormatStr.sString(Texto, 18, CapaUtil.zFormatStr.TipoAlineado.Izdo)
+                        Cadena1 = CapaUtil.zFormatStr.sString(Texto, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                         Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha_Documento_Abono, CapaUtil.zFormatStr.TipoFecha.Corta, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                         Impresora.EscribirTexto("Docum. Abono    " & Cadena1 & " " & Cadena2)
                     End If

@@ -50,13 +50,13 @@ Partial Public Class SalesReports3
             ' The whole company block is skipped when no company name is set, even if the address
             ' or tax ID are.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                sLinea = zFormatStr.sString(Parametro("ParamNombreEmp"), pVar.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sLinea = zFormatStr.sString(Parametro("ParamNombreEmp"), pVar.Ancho, zFormatStr.TipoAlineado.Centro)
                 pImp.EscribirTexto(sLinea)
-                sLinea = zFormatStr.sString(Parametro("ParamDireccionEmp"), pVar.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sLinea = zFormatStr.sString(Parametro("ParamDireccionEmp"), pVar.Ancho, zFormatStr.TipoAlineado.Centro)
                 pImp.EscribirTexto(sLinea)
-                sLinea = zFormatStr.sString(Parametro("ParamPoblacionEmp"), pVar.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sLinea = zFormatStr.sString(Parametro("ParamPoblacionEmp"), pVar.Ancho, zFormatStr.TipoAlineado.Centro)
                 pImp.EscribirTexto(sLinea)
-                sLinea = zFormatStr.sString(Parametro("ParamNifEmp"), pVar.Ancho, zFormatStr.TipoAlineado.Centrado)
+                sLinea = zFormatStr.sString(Parametro("ParamNifEmp"), pVar.Ancho, zFormatStr.TipoAlineado.Centro)
                 pImp.EscribirTexto(sLinea)
                 pImp.EscribirTexto(" ")
 
@@ -156,7 +156,7 @@ Partial Public Class SalesReports3
                 pImp.EscribirTexto(pVar.Ralla)
 
 
-                pImp.EscribirTexto(zFormatStr.sString(Traduc(6121) & MonedaPpal, pVar.Ancho, zFormatStr.TipoAlineado.Centrado))
+                pImp.EscribirTexto(zFormatStr.sString(Traduc(6121) & MonedaPpal, pVar.Ancho, zFormatStr.TipoAlineado.Centro))
                 pImp.EscribirTexto(" ")
                 pImp.EscribirTexto("% " & MonedaSecu & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & MonedaPpal)
                 ' Only breakdown rows for the current terminal are printed, and the rest of dtIva
@@ -172,7 +172,7 @@ Partial Public Class SalesReports3
             Next I
 
             ' Printed once after all terminals, even when none were found.
-            sLinea = zFormatStr.sString(Traduc(5900), pVar.Ancho, zFormatStr.TipoAlineado.Centrado)
+            sLinea = zFormatStr.sString(Traduc(5900), pVar.Ancho, zFormatStr.TipoAlineado.Centro)
             pImp.EscribirTexto(sLinea)
 
         End Sub

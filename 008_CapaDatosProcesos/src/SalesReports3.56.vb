@@ -376,16 +376,16 @@ Partial Public Class SalesReports3
             ' Cabeceras
             If CType(Parametro("ParamNombreEmp"), String) <> "" Then
 
-                vt.Linea = zFormatStr.sString(CType(Parametro("ParamNombreEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                vt.Linea = zFormatStr.sString(CType(Parametro("ParamNombreEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(vt.Linea)
 
-                vt.Linea = zFormatStr.sString(CType(Parametro("ParamDireccionEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                vt.Linea = zFormatStr.sString(CType(Parametro("ParamDireccionEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(vt.Linea)
 
-                vt.Linea = zFormatStr.sString(CType(Parametro("ParamPoblacionEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                vt.Linea = zFormatStr.sString(CType(Parametro("ParamPoblacionEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(vt.Linea)
 
-                vt.Linea = zFormatStr.sString(CType(Parametro("ParamNifEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+                vt.Linea = zFormatStr.sString(CType(Parametro("ParamNifEmp"), String), vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(vt.Linea)
 
                 Imp.EscribirTexto(" ")
@@ -488,7 +488,7 @@ Partial Public Class SalesReports3
 
                 'Resumen de IVa equivalentes
 
-                Imp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & aayk, vt.Ancho, zFormatStr.TipoAlineado.Centrado))
+                Imp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & aayk, vt.Ancho, zFormatStr.TipoAlineado.Centro))
                 Imp.EscribirTexto(" ")
                 Imp.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & aayk)
                 For Each iva_impIva In azjp.Select()
@@ -501,7 +501,7 @@ Partial Public Class SalesReports3
                 Next
 
                 Imp.EscribirTexto((vt.Ralla))
-                Imp.EscribirTexto((zFormatStr.sString(Traducs.Traducs.Traduc(6125), vt.Ancho, zFormatStr.TipoAlineado.Centrado)))
+                Imp.EscribirTexto((zFormatStr.sString(Traducs.Traducs.Traduc(6125), vt.Ancho, zFormatStr.TipoAlineado.Centro)))
                 Imp.EscribirTexto((" "))
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(5251) & "           " & Traducs.Traducs.Traduc(6126) & "    " & Traducs.Traducs.Traduc(3370))
 
@@ -538,7 +538,7 @@ Partial Public Class SalesReports3
 
             Next
 
-            vt.Linea = zFormatStr.sString(Traducs.Traducs.Traduc(5900), vt.Ancho, zFormatStr.TipoAlineado.Centrado)
+            vt.Linea = zFormatStr.sString(Traducs.Traducs.Traduc(5900), vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Imp.EscribirTexto(vt.Linea)
         End Sub
 

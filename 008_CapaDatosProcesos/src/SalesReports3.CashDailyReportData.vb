@@ -52,13 +52,13 @@ Partial Public Class SalesReports3
             VarTrabajo.Ralla = New String("-", VarTrabajo.Ancho)
             ' Cabecera del informe.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                Cadena = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 oS.EscribirTexto(Cadena)
-                Cadena = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 oS.EscribirTexto(Cadena)
-                Cadena = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 oS.EscribirTexto(Cadena)
-                Cadena = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 oS.EscribirTexto(Cadena)
                 oS.EscribirTexto(" ")
             End If
@@ -156,7 +156,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(1384) + Cadena1)
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 ' Ventas Fuera Plato
-                oS.EscribirTexto(zFormatStr.sString(Traduc(6372), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado))
+                oS.EscribirTexto(zFormatStr.sString(Traduc(6372), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 oS.EscribirTexto(Traduc(3794) + "                 " + Traduc(3370))
                 ' Bucle de lineas.
@@ -189,7 +189,7 @@ Partial Public Class SalesReports3
                 TerminalRot = 0
             Next
             ' Printed once after all terminal blocks, even when there are none.
-            Cadena1 = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+            Cadena1 = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             oS.EscribirTexto(Cadena1)
 
         End Sub

@@ -43,13 +43,13 @@ Partial Public Class SalesReports3
             VarTrabajo.Ralla = New String("-", VarTrabajo.Ancho)
             ' Cabecera del informe.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                Cadena = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 oS.EscribirTexto(Cadena)
-                Cadena = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 oS.EscribirTexto(Cadena)
-                Cadena = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 oS.EscribirTexto(Cadena)
-                Cadena = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+                Cadena = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 oS.EscribirTexto(Cadena)
                 oS.EscribirTexto(" ")
             End If
@@ -138,7 +138,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(" ")
             Next
             ' Printed once after all terminal blocks, even when there are none.
-            Cadena = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centrado)
+            Cadena = zFormatStr.sString(Traduc(5900), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             oS.EscribirTexto(Cadena)
         End Sub
 

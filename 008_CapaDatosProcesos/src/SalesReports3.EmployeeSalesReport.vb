@@ -279,13 +279,13 @@ Partial Public Class SalesReports3
 
             ' The company block prints only when a company name is given.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                d1 = sString(Parametro("ParamNombreEmp"), xvar.Ancho, TipoAlineado.Centrado)
+                d1 = sString(Parametro("ParamNombreEmp"), xvar.Ancho, TipoAlineado.Centro)
                 xImp.EscribirTexto(d1)
-                d1 = sString(Parametro("ParamDireccionEmp"), xvar.Ancho, TipoAlineado.Centrado)
+                d1 = sString(Parametro("ParamDireccionEmp"), xvar.Ancho, TipoAlineado.Centro)
                 xImp.EscribirTexto(d1)
-                d1 = sString(Parametro("ParamPoblacionEmp"), xvar.Ancho, TipoAlineado.Centrado)
+                d1 = sString(Parametro("ParamPoblacionEmp"), xvar.Ancho, TipoAlineado.Centro)
                 xImp.EscribirTexto(d1)
-                d1 = sString(Parametro("ParamNifEmp"), xvar.Ancho, TipoAlineado.Centrado)
+                d1 = sString(Parametro("ParamNifEmp"), xvar.Ancho, TipoAlineado.Centro)
                 xImp.EscribirTexto(d1)
                 xImp.EscribirTexto(" ")
             End If
@@ -435,7 +435,7 @@ Partial Public Class SalesReports3
             d2 = sDecimal(PMC_Tot, TipoDecimales.SeisCifras, 2, True, False, 11, TipoAlineado.Derecha)
             xImp.EscribirTexto(d1 + " " + d2)
             xImp.EscribirTexto(xvar.Ralla)
-            d1 = sString(Traduc(5900), xvar.Ancho, TipoAlineado.Centrado)
+            d1 = sString(Traduc(5900), xvar.Ancho, TipoAlineado.Centro)
             xImp.EscribirTexto(d1)
 
         End Sub

@@ -207,13 +207,13 @@ Partial Public Class SalesReports3
 			VarTrabajo.Ralla = New String("-"c, VarTrabajo.Ancho)
 
 			If Parametro("ParamNombreEmp") <> "" Then
-				Textos = sString(Parametro("ParamNombreEmp"), VarTrabajo.Ancho, TipoAlineado.alCentro)
+				Textos = sString(Parametro("ParamNombreEmp"), VarTrabajo.Ancho, TipoAlineado.Centro)
 				Imp.EscribirTexto(Textos)
-				Textos = sString(Parametro("ParamDireccionEmp"), VarTrabajo.Ancho, TipoAlineado.alCentro)
+				Textos = sString(Parametro("ParamDireccionEmp"), VarTrabajo.Ancho, TipoAlineado.Centro)
 				Imp.EscribirTexto(Textos)
-				Textos = sString(Parametro("ParamPoblacionEmp"), VarTrabajo.Ancho, TipoAlineado.alCentro)
+				Textos = sString(Parametro("ParamPoblacionEmp"), VarTrabajo.Ancho, TipoAlineado.Centro)
 				Imp.EscribirTexto(Textos)
-				Textos = sString(Parametro("ParamNifEmp"), VarTrabajo.Ancho, TipoAlineado.alCentro)
+				Textos = sString(Parametro("ParamNifEmp"), VarTrabajo.Ancho, TipoAlineado.Centro)
 				Imp.EscribirTexto(Textos)
 				Imp.EscribirTexto(" ")
 			End If
@@ -270,7 +270,7 @@ Partial Public Class SalesReports3
 
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
-					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.sinDecimales, , True, , 6, TipoAlineado.alIzquierda)
+					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.sinDecimales, , True, , 6, TipoAlineado.Izquierda)
 					Textos2 = sString(EmployeeMaintenance.CompanyNameResolver(FilaCabecera.Empleado_Cierre), 30)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 
@@ -290,10 +290,10 @@ Partial Public Class SalesReports3
 					' This list also includes the code-100 difference row created in GenerarDatos.
 					For Each FilaD In Me.DsImpuestosAcumuladosFp
 						If FilaD.Terminal = ContrTerm Then
-							Textos = sDecimal(FilaD.NumericoInt1, TipoDecimales.sinDecimales, , True, , 5, TipoAlineado.alDerecha)
-							Textos2 = sDecimal(FilaD.Numerico1, TipoDecimales.sinDecimales, 0, True, False, 2, TipoAlineado.alIzquierda)
-							Textos3 = sString(FilaD.Cadena1, 15, TipoAlineado.alIzquierda)
-							Textos4 = sDecimal(FilaD.Numerico2, 6, 2, True, False, 10, TipoAlineado.alDerecha)
+							Textos = sDecimal(FilaD.NumericoInt1, TipoDecimales.sinDecimales, , True, , 5, TipoAlineado.Derecha)
+							Textos2 = sDecimal(FilaD.Numerico1, TipoDecimales.sinDecimales, 0, True, False, 2, TipoAlineado.Izquierda)
+							Textos3 = sString(FilaD.Cadena1, 15, TipoAlineado.Izquierda)
+							Textos4 = sDecimal(FilaD.Numerico2, 6, 2, True, False, 10, TipoAlineado.Derecha)
 							Imp.EscribirTexto("(" & Textos & ")" + " " + Textos2 + " " + Textos3 + " " + Textos4)
 						End If
 					Next
@@ -301,12 +301,12 @@ Partial Public Class SalesReports3
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
 
-					Textos = sString(Traducs.Traducs.Traduc(5898), 20, TipoAlineado.alIzquierda)
-					Textos2 = sDecimal(Contador, TipoDecimales.sinDecimales, , True, , 10, TipoAlineado.alDerecha)
+					Textos = sString(Traducs.Traducs.Traduc(5898), 20, TipoAlineado.Izquierda)
+					Textos2 = sDecimal(Contador, TipoDecimales.sinDecimales, , True, , 10, TipoAlineado.Derecha)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 
-					Textos = sString(Traducs.Traducs.Traduc(5899), 20, TipoAlineado.alIzquierda)
-					Textos2 = sDecimal(Importe, 6, 2, True, False, 10, TipoAlineado.alDerecha)
+					Textos = sString(Traducs.Traducs.Traduc(5899), 20, TipoAlineado.Izquierda)
+					Textos2 = sDecimal(Importe, 6, 2, True, False, 10, TipoAlineado.Derecha)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
@@ -320,8 +320,8 @@ Partial Public Class SalesReports3
 
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
-					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.sinDecimales, , True, , 6, TipoAlineado.alIzquierda)
-					Textos2 = sString(EmployeeMaintenance.CompanyNameResolver(FilaCabecera.Empleado_Cierre), 30, TipoAlineado.alIzquierda)
+					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.sinDecimales, , True, , 6, TipoAlineado.Izquierda)
+					Textos2 = sString(EmployeeMaintenance.CompanyNameResolver(FilaCabecera.Empleado_Cierre), 30, TipoAlineado.Izquierda)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
@@ -329,10 +329,10 @@ Partial Public Class SalesReports3
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 				End If
 
-				Textos = sString(FilaCabecera.Numero_Documento, 18, TipoAlineado.alIzquierda)
-				Textos2 = sFecha(FilaCabecera.Fecha, TipoFecha.dd_mm_yy, , 10, TipoAlineado.alDerecha)
-				Textos3 = sFecha(FilaCabecera.Hora_Cierre, TipoFecha.minutos_segundos, , 5, TipoAlineado.alIzquierda)
-				Textos4 = sDecimal(FilaCabecera.Total_Con_Propina, 6, 2, True, False, 9, TipoAlineado.alDerecha)
+				Textos = sString(FilaCabecera.Numero_Documento, 18, TipoAlineado.Izquierda)
+				Textos2 = sFecha(FilaCabecera.Fecha, TipoFecha.dd_mm_yy, , 10, TipoAlineado.Derecha)
+				Textos3 = sFecha(FilaCabecera.Hora_Cierre, TipoFecha.minutos_segundos, , 5, TipoAlineado.Izquierda)
+				Textos4 = sDecimal(FilaCabecera.Total_Con_Propina, 6, 2, True, False, 9, TipoAlineado.Derecha)
 				Imp.EscribirTexto(Textos + " " + Textos2 + " " + Textos3 + " " + Textos4)
 				Contador += 1
 
@@ -348,10 +348,10 @@ Partial Public Class SalesReports3
 
 				For Each FilaD In DsImpuestosAcumuladosFp
 					If FilaD.Terminal = ContrTerm Then
-						Textos = sDecimal(FilaD.NumericoInt1, TipoDecimales.sinDecimales, , True, , 5, TipoAlineado.alDerecha)
-						Textos2 = sDecimal(FilaD.Numerico1, TipoDecimales.sinDecimales, , True, , 2, TipoAlineado.alIzquierda)
-						Textos3 = sString(FilaD.Cadena1, 15, TipoAlineado.alIzquierda)
-						Textos4 = sDecimal(FilaD.Numerico2, 6, 2, True, False, 10, TipoAlineado.alDerecha)
+						Textos = sDecimal(FilaD.NumericoInt1, TipoDecimales.sinDecimales, , True, , 5, TipoAlineado.Derecha)
+						Textos2 = sDecimal(FilaD.Numerico1, TipoDecimales.sinDecimales, , True, , 2, TipoAlineado.Izquierda)
+						Textos3 = sString(FilaD.Cadena1, 15, TipoAlineado.Izquierda)
+						Textos4 = sDecimal(FilaD.Numerico2, 6, 2, True, False, 10, TipoAlineado.Derecha)
 						Imp.EscribirTexto("(" & Textos & ")" + " " + Textos2 + " " + Textos3 + " " + Textos4)
 					End If
 				Next
@@ -359,12 +359,12 @@ Partial Public Class SalesReports3
 				Imp.EscribirTexto(VarTrabajo.Ralla)
 
 
-				Textos = sString(Traducs.Traducs.Traduc(5898), 20, TipoAlineado.alIzquierda)
-				Textos2 = sDecimal(Contador, TipoDecimales.sinDecimales, , True, , 10, TipoAlineado.alDerecha)
+				Textos = sString(Traducs.Traducs.Traduc(5898), 20, TipoAlineado.Izquierda)
+				Textos2 = sDecimal(Contador, TipoDecimales.sinDecimales, , True, , 10, TipoAlineado.Derecha)
 				Imp.EscribirTexto(Textos & " " & Textos2)
 
-				Textos = sString(Traducs.Traducs.Traduc(5899), 20, TipoAlineado.alIzquierda)
-				Textos2 = sDecimal(Importe, 6, 2, True, False, 10, TipoAlineado.alDerecha)
+				Textos = sString(Traducs.Traducs.Traduc(5899), 20, TipoAlineado.Izquierda)
+				Textos2 = sDecimal(Importe, 6, 2, True, False, 10, TipoAlineado.Derecha)
 				Imp.EscribirTexto(Textos & " " & Textos2)
 				Contador = 0
 				Importe = 0
@@ -376,7 +376,7 @@ Partial Public Class SalesReports3
 
 			Imp.EscribirTexto(" ")
 
-			Textos = sString(Traducs.Traducs.Traduc(5900), VarTrabajo.Ancho, TipoAlineado.alCentro)
+			Textos = sString(Traducs.Traducs.Traduc(5900), VarTrabajo.Ancho, TipoAlineado.Centro)
 			Imp.EscribirTexto(Textos)
 		End Sub
 

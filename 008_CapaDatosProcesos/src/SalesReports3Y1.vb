@@ -137,11 +137,11 @@ Partial Public Class SalesReports3
                 ' totalled.
                 For Each iY In azcw.Select("", "Cadena2")
 
-                    iCad1 = zFormatStr.sString(iY.Cadena1, lcadena, zFormatStr.TipoAlineado.Izq)
-                    iCad2 = zFormatStr.sDecimal(iY.Numerico1, zFormatStr.TipoDecimales.DosDecimales, 3, True, False, 8, zFormatStr.TipoAlineado.Der)
-                    iCad3 = zFormatStr.sDecimal(iY.Numerico2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 8, zFormatStr.TipoAlineado.Der)
-                    iCad4 = zFormatStr.sString(iY.Cadena2, 18, zFormatStr.TipoAlineado.Izq)
-                    iCad5 = zFormatStr.sDecimal(iY.Numerico4, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Der)
+                    iCad1 = zFormatStr.sString(iY.Cadena1, lcadena, zFormatStr.TipoAlineado.Izquierda)
+                    iCad2 = zFormatStr.sDecimal(iY.Numerico1, zFormatStr.TipoDecimales.DosDecimales, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                    iCad3 = zFormatStr.sDecimal(iY.Numerico2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                    iCad4 = zFormatStr.sString(iY.Cadena2, 18, zFormatStr.TipoAlineado.Izquierda)
+                    iCad5 = zFormatStr.sDecimal(iY.Numerico4, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
 
                     impresion.EscribirTexto(iCad1 & " " & iCad2 & " " & iCad3 & " " & iCad4 & " " & iCad5)
 
@@ -155,11 +155,11 @@ Partial Public Class SalesReports3
 
                 ' The total lines use wider 11-character amounts than the 8-character detail
                 ' columns, so large sums still fit.
-                iCad1 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izq)
-                iCad2 = zFormatStr.sDecimal(iTot1, zFormatStr.TipoDecimales.DosDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Der)
+                iCad1 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
+                iCad2 = zFormatStr.sDecimal(iTot1, zFormatStr.TipoDecimales.DosDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 impresion.EscribirTexto(iCad1 & " " & iCad2)
-                iCad1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izq)
-                iCad2 = zFormatStr.sDecimal(iTot2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 11, zFormatStr.TipoAlineado.Der)
+                iCad1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
+                iCad2 = zFormatStr.sDecimal(iTot2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 impresion.EscribirTexto(iCad1 & " " & iCad2)
                 impresion.EscribirTexto(.Ralla)
 

@@ -864,7 +864,7 @@ Partial Public Class ImportRunner
                             If vComponents.GetUpperBound(0) >= vIndexMinLin Then
                                 ' Each bad line is reported and skipped with Continue For. The
                                 ' note is still saved without it.
-                                If TryParseBdp(vComponents(1), vCodigoArticulo) = False Then
+                                If zDecimales.TryParseRenverel(vComponents(1), vCodigoArticulo) = False Then
                                     If vRapport Then
                                         vErrores &= String.Format("EL CÓDIGO DEL ARTÍCULO {0} NO ES VÁLIDO >>> {1}", vComponents(1), vCvsBufer) & vbCrLf
                                     End If
@@ -895,13 +895,13 @@ Partial Public Class ImportRunner
 
                                 vDesArt = vArticulo.Cabecera.Descripcion
 
-                                If TryParseBdp(vComponents(8), vUnidades) = False Then
+                                If zDecimales.TryParseRenverel(vComponents(8), vUnidades) = False Then
                                     If vRapport Then
                                         vErrores &= String.Format("EL CAMPO 'UNIDADES' {0} NO ES CORRECTO >>> {1}", vComponents(8), vCvsBufer) & vbCrLf
                                     End If
                                     Continue For
                                 End If
-                                If TryParseBdp(vComponents(15), vPreu) = False Then
+                                If zDecimales.TryParseRenverel(vComponents(15), vPreu) = False Then
                                     If vRapport Then
                                         vErrores &= String.Format("EL CAMPO 'IMPORTE UNITARIO' {0} NO ES CORRECTO >>> {1}", vComponents(15), vCvsBufer) & vbCrLf
                                     End If

@@ -339,14 +339,14 @@ Inherits ParameterListing
         ' The address, town and tax-id lines are printed only with a company name, even when they
         ' are empty.
         If Parametro("ParamNombreEmp") <> "" Then
-            CabDatos = sString(Parametro("ParamNombreEmp"), TLin.Ancho, TipoAlineado.Centrado)
+            CabDatos = sString(Parametro("ParamNombreEmp"), TLin.Ancho, TipoAlineado.Centro)
             ImpresionG.EscribirTexto(CabDatos)
 
-            CabDatos = sString(Parametro("ParamDireccionEmp"), TLin.Ancho, TipoAlineado.Centrado)
+            CabDatos = sString(Parametro("ParamDireccionEmp"), TLin.Ancho, TipoAlineado.Centro)
             ImpresionG.EscribirTexto(CabDatos)
-            CabDatos = sString(Parametro("ParamPoblacionEmp"), TLin.Ancho, TipoAlineado.Centrado)
+            CabDatos = sString(Parametro("ParamPoblacionEmp"), TLin.Ancho, TipoAlineado.Centro)
             ImpresionG.EscribirTexto(CabDatos)
-            CabDatos = sString(Parametro("ParamNifEmp"), TLin.Ancho, TipoAlineado.Centrado)
+            CabDatos = sString(Parametro("ParamNifEmp"), TLin.Ancho, TipoAlineado.Centro)
             ImpresionG.EscribirTexto(CabDatos)
 
             ImpresionG.EscribirTexto(" ")
@@ -485,7 +485,7 @@ Inherits ParameterListing
         ImpresionG.EscribirTexto(TLin.Ralla)
 
         ImpresionG.EscribirTexto(" ")
-        Concepto = sString(Traduc(5900), TLin.Ancho, TipoAlineado.Centrado)
+        Concepto = sString(Traduc(5900), TLin.Ancho, TipoAlineado.Centro)
         ImpresionG.EscribirTexto(Concepto)
 
     End Sub
