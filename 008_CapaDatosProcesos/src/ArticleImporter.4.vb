@@ -172,7 +172,7 @@ Partial Public Class ArticleImporter
                 ' stopping the terminal. A non-empty name gets the "@\" prefix, for example
                 ' "fondo.jpg" becomes "@\fondo.jpg".
                 Try
-                    rutaImagen = MyInstances.Runtime2.FileSystem.GetName(Pp.CampoString(20, 0))
+                    rutaImagen = My.Computer.FileSystem.GetName(Pp.CampoString(20, 0))
                     If rutaImagen <> "" Then
                         rutaImagen = prefijoRuta & rutaImagen
                     End If

@@ -29,7 +29,7 @@ Partial Public Class ArticleImporter2
         ' 2 -  Si el fichero de calles existe lo leemos
         ' ------------------------------------------------------------------------
 
-        If (MyInstances.Runtime2.FileSystem.FileExists(FicheroCalles)) Then
+        If (My.Computer.FileSystem.FileExists(FicheroCalles)) Then
 
 
             ' -------------------------------------------------------------------------
@@ -92,7 +92,7 @@ Partial Public Class ArticleImporter2
             ' ------------------------------------------------------------------------
             Dim FileContents As String = ""
             Try
-                FileContents = MyInstances.Runtime2.FileSystem.ReadAllText(FicheroCalles)
+                FileContents = My.Computer.FileSystem.ReadAllText(FicheroCalles)
             Catch ex As Exception
                 ' A file that cannot be read ends the import whether or not Rapport is set; the
                 ' log entry is the only trace of the failure.

@@ -11,7 +11,7 @@ Partial Public Class ArticleImporter2
         Dim pSeparador As String = ResolveSeparator(BWDTImp.Separador)
 
         ' A missing file ends the import silently, before any report log is opened.
-        If MyInstances.Runtime2.FileSystem.FileExists(pFicheroAlternativos) = False Then Exit Sub
+        If My.Computer.FileSystem.FileExists(pFicheroAlternativos) = False Then Exit Sub
 
         If pRapportaje = True Then EventLogger.WriteLog(pFicheroRapport, oObjetivosEliminar)
 

@@ -29,7 +29,7 @@ Partial Public Class ArticleImporter2
 
         ' A missing file ends the import before the report is opened, so nothing at all is written
         ' for it.
-        If Not MyInstances.Runtime2.FileSystem.FileExists(FCli) Then Exit Sub
+        If Not My.Computer.FileSystem.FileExists(FCli) Then Exit Sub
 
         If Rapport Then ' O sea, hay que sacar un informille
             EventLogger.WriteLog(FichRapport, par_nologs)

@@ -22,7 +22,7 @@ Partial Public Class ArticleImporter2
         Dim separador As String = ResolveSeparator(ditr.Separador)
 
         ' If the file does not exist, the import does nothing and writes no report.
-        If MyInstances.Runtime2.FileSystem.FileExists(ficheroProveedores) Then
+        If My.Computer.FileSystem.FileExists(ficheroProveedores) Then
             Dim existe As Boolean
             Dim errores As String
 
@@ -387,7 +387,7 @@ Partial Public Class ArticleImporter2
         Dim ficheroCamareros As String = ditr.FicheroCamareros
         Dim separador As String = ResolveSeparator(ditr.Separador)
 
-        If MyInstances.Runtime2.FileSystem.FileExists(ficheroCamareros) Then
+        If My.Computer.FileSystem.FileExists(ficheroCamareros) Then
             Dim existe As Boolean
             Dim errores As String
 

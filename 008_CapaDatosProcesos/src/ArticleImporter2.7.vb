@@ -22,7 +22,7 @@ Partial Public Class ArticleImporter2
         Dim CrearDepartamento As Boolean = fila.ArtTyCCrearDepartamento
         Dim CaracterSeparador As String = ResolveSeparator(fila.Separador)
         ' When the file does not exist the method returns at once, with nothing logged.
-        If MyInstances.Runtime2.FileSystem.FileExists(ArchivoArticulos) Then
+        If My.Computer.FileSystem.FileExists(ArchivoArticulos) Then
             ' With qUIER off, every AddLogLine call below is skipped. Rejected lines leave no
             ' trace, but the import still goes on.
             If qUIER Then

@@ -56,7 +56,7 @@ Partial Public Class ArticleImporter2
         vendible = importRow.ArtVendible
 
         ' If the file does not exist, nothing happens, not even a report entry.
-        If (MyInstances.Runtime2.FileSystem.FileExists(ficheroArticulos)) Then
+        If (My.Computer.FileSystem.FileExists(ficheroArticulos)) Then
             If rapport Then
                 EventLogger.WriteLog(ficheroRapport, appendLog)
             End If

@@ -228,8 +228,8 @@ Partial Public Class ArticleImporter3
                     Dim NombreImag As String = zClsAplicacion.Rutas.ImagenesCompartidas & "\" & "FotoCliente-" & kt.CurrentRow.Codigo & ".jpg"
                     ' An earlier photo for the same code is deleted first, so the copy never meets
                     ' an existing target.
-                    If MyInstances.Runtime2.FileSystem.FileExists(NombreImag) Then MyInstances.Runtime2.FileSystem.DeleteFile(NombreImag)
-                    MyInstances.Runtime2.FileSystem.CopyFile(d.CampoString(82, 0), NombreImag)
+                    If My.Computer.FileSystem.FileExists(NombreImag) Then My.Computer.FileSystem.DeleteFile(NombreImag)
+                    My.Computer.FileSystem.CopyFile(d.CampoString(82, 0), NombreImag)
                     kt.CurrentRow.Ruta_Foto = "#FotoCliente-" & kt.CurrentRow.Codigo & ".jpg"
                 End If
             Catch Exc As Exception

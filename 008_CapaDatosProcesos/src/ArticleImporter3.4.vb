@@ -193,7 +193,7 @@ Partial Public Class ArticleImporter3
         ' keeps an empty Ruta_Grafico rather than the bare prefix.
         Try
           'Controlamos que el nombre tenga extensión para que no de excepción si se está insertando un artículo sin fichero de imagen
-          NombreImagen = MyInstances.Runtime2.FileSystem.GetName(Origen.CampoString(41))
+          NombreImagen = My.Computer.FileSystem.GetName(Origen.CampoString(41))
           If NombreImagen <> "" Then
             NombreImagen = RutaAuxWeb & NombreImagen
           End If
@@ -946,7 +946,7 @@ Partial Public Class ArticleImporter3
 
         Try
           'Controlamos que el nombre tenga extensión para que no de excepción si se está insertando un artículo sin fichero de imagen
-          NombreImagen = MyInstances.Runtime2.FileSystem.GetName(Origen.CampoString(41))
+          NombreImagen = My.Computer.FileSystem.GetName(Origen.CampoString(41))
           If NombreImagen <> "" Then
             NombreImagen = RutaAuxWeb & NombreImagen
           End If

@@ -195,7 +195,7 @@ Partial Public Class ArticleImporter3
         ' Any exception while resolving the graphic name leaves the path empty, so a bad graphic
         ' never stops the profile import.
         Try
-            graphicPath = MyInstances.Runtime2.FileSystem.GetName(fats.CampoString(15))
+            graphicPath = My.Computer.FileSystem.GetName(fats.CampoString(15))
             If graphicPath <> "" Then
                 ' The folder prefix is only added when a name was found. A resolved name "x.bmp"
                 ' becomes "@\Plus\x.bmp".

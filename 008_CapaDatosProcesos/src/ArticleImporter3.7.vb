@@ -287,7 +287,7 @@ Partial Public Class ArticleImporter3
                 ' fondo.jpg is stored as @\fondo.jpg. An empty name stays empty, and any exception
                 ' leaves the path empty instead of stopping the terminal import.
                 Try
-                    rutaImagen = MyInstances.Runtime2.FileSystem.GetName(terminalFats.CampoString(20, 0))
+                    rutaImagen = My.Computer.FileSystem.GetName(terminalFats.CampoString(20, 0))
                     If rutaImagen <> "" Then
                         rutaImagen = prefijoRuta & rutaImagen
                     End If

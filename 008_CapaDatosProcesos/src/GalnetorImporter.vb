@@ -33,7 +33,7 @@ Partial Public Class GalnetorImporter
         Dim IvaSS As Decimal = pRow.IvaSS
 
         ' When the file does not exist, the method returns without touching the report.
-        If MyInstances.Runtime2.FileSystem.FileExists(FicheroArticulos) Then
+        If My.Computer.FileSystem.FileExists(FicheroArticulos) Then
 
             Dim a As New CapaUtil.zTableAdapter
             Dim ta As New CapaUtil.zTableAdapter
@@ -78,7 +78,7 @@ Partial Public Class GalnetorImporter
             If Not (New FamilyLookup).Leer(ArtFamilia) Then
                 If Rapport Then
                     Detalle &= String.Format("LA FAMILIA ESPECIFICADA POR DEFECTO: {0} NO EXISTE.", ArtFamilia) & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End If
@@ -86,7 +86,7 @@ Partial Public Class GalnetorImporter
             If Not (New SubfamilyLookup).Leer(ArtSubfamilia) Then
                 If Rapport Then
                     Detalle &= String.Format("LA SUBFAMILIA ESPECIFICADA POR DEFECTO: {0} NO EXISTE.", ArtSubfamilia) & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End If
@@ -94,7 +94,7 @@ Partial Public Class GalnetorImporter
             If Not (New DepartmentLookup(False, False)).Leer(ArtDepartamento) Then
                 If Rapport Then
                     Detalle &= String.Format("EL DEPARTAMENTO ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", ArtDepartamento) & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End If
@@ -116,7 +116,7 @@ Partial Public Class GalnetorImporter
             Else
                 If Rapport Then
                     Detalle &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End If
@@ -132,7 +132,7 @@ Partial Public Class GalnetorImporter
             Else
                 If Rapport Then
                     Detalle &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End If
@@ -148,7 +148,7 @@ Partial Public Class GalnetorImporter
             Else
                 If Rapport Then
                     Detalle &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End If
@@ -164,7 +164,7 @@ Partial Public Class GalnetorImporter
             Else
                 If Rapport Then
                     Detalle &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End If
@@ -180,7 +180,7 @@ Partial Public Class GalnetorImporter
             Else
                 If Rapport Then
                     Detalle &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End If
@@ -197,7 +197,7 @@ Partial Public Class GalnetorImporter
 
                 If Rapport Then
                     Detalle &= String.Format("EL FICHERO DE ARTÍCULOS: {0} ES DEMASIADO GRANDE O ERRÓNEO.", NomFichero) & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
             End Try
@@ -441,7 +441,7 @@ Partial Public Class GalnetorImporter
             Next K
             ' This file's whole report section is appended once, after the last line.
             If Rapport Then
-                MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
             End If
         End If
 
@@ -462,7 +462,7 @@ Partial Public Class GalnetorImporter
         Dim FicheroRapport As String = pRow.FicheroRapport
         Dim FicheroAlternativos As String = pRow.FicheroAlternativos
 
-        If MyInstances.Runtime2.FileSystem.FileExists(FicheroAlternativos) Then
+        If My.Computer.FileSystem.FileExists(FicheroAlternativos) Then
 
             Dim a As New CapaUtil.zTableAdapter
             Dim rowAlter As CapaDatos.DsArticulos.Articulos_AlternativosRow
@@ -504,7 +504,7 @@ Partial Public Class GalnetorImporter
 
                 If Rapport Then
                     Detalle &= String.Format("EL FICHERO DE CÓDIGOS ALTERNATIVOS: {0} ES DEMASIADO GRANDE O ERRÓNEO.", NomFichero) & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
 
@@ -674,7 +674,7 @@ Partial Public Class GalnetorImporter
             Next K
 
             If Rapport Then
-                MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
             End If
 
         End If
@@ -695,7 +695,7 @@ Partial Public Class GalnetorImporter
         Dim FicheroRapport As String = pRow.FicheroRapport
         Dim FicheroOfertas As String = pRow.FicheroOfertas
 
-        If MyInstances.Runtime2.FileSystem.FileExists(FicheroOfertas) Then
+        If My.Computer.FileSystem.FileExists(FicheroOfertas) Then
 
             Dim a As New CapaUtil.zTableAdapter
 
@@ -732,7 +732,7 @@ Partial Public Class GalnetorImporter
 
                 If Rapport Then
                     Detalle &= String.Format("EL FICHERO DE OFERTAS: {0} ES DEMASIADO GRANDE O ERRÓNEO.", NomFichero) & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Return
 
@@ -868,7 +868,7 @@ Partial Public Class GalnetorImporter
             Next K
 
             If Rapport Then
-                MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
             End If
 
 
@@ -900,7 +900,7 @@ Partial Public Class GalnetorImporter
 
         ' FicheroAlbaC names a folder, not a file. When the folder does not exist, nothing happens
         ' and no report is written.
-        If MyInstances.Runtime2.FileSystem.DirectoryExists(FicheroAlbaC) Then
+        If My.Computer.FileSystem.DirectoryExists(FicheroAlbaC) Then
 
             Dim a As New CapaUtil.zTableAdapter
             Dim IniCampo(0 To 13) As Integer
@@ -976,7 +976,7 @@ Partial Public Class GalnetorImporter
             If Not (New SupplierReader).Leer(AlbaCProveedor) Then
                 If Rapport Then
                     Detalle &= String.Format("EL PROVEEDOR ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", AlbaCProveedor) & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Exit Sub
             End If
@@ -984,7 +984,7 @@ Partial Public Class GalnetorImporter
             If Not (New WarehouseLookup).Leer(AlbaCAlmacen) Then
                 If Rapport Then
                     Detalle &= String.Format("EL ALMACÉN ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", AlbaCAlmacen) & Chr(13) + Chr(10)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                    My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                 End If
                 Exit Sub
             End If
@@ -993,7 +993,7 @@ Partial Public Class GalnetorImporter
             ta.Fill(dtiva, "*", "Iva", "", "Codigo", False, True, "")
 
             'Selección de todos los ficheros
-            Dim Ficheros As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = MyInstances.Runtime2.FileSystem.GetFiles(FicheroAlbaC, FileIO.SearchOption.SearchTopLevelOnly, {"*.fac"})
+            Dim Ficheros As System.Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(FicheroAlbaC, FileIO.SearchOption.SearchTopLevelOnly, {"*.fac"})
 
             '----------------------------
             'CARGAR UN FICHERO POR ALBARÁN
@@ -1013,7 +1013,7 @@ Partial Public Class GalnetorImporter
 
                     If Rapport Then
                         Detalle &= String.Format("EL FICHERO DE ALBARANES DE COMPRA: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", NomFichero) & Chr(13) + Chr(10)
-                        MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                        My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
                     End If
 
                     ErrorCarga = True
@@ -1338,7 +1338,7 @@ Partial Public Class GalnetorImporter
 
             Next NomFichero
             If Rapport Then
-                MyInstances.Runtime2.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
+                My.Computer.FileSystem.WriteAllText(FicheroRapport, Detalle, True)
             End If
 
         End If

@@ -28,7 +28,7 @@ Partial Public Class ImportProcessor4
 
         ' A missing folder ends the import silently. No report is written even when lRapport is
         ' set.
-        If Not MyInstances.Runtime2.FileSystem.DirectoryExists(lRutaArticulos) Then Exit Sub
+        If Not My.Computer.FileSystem.DirectoryExists(lRutaArticulos) Then Exit Sub
         '---------------------------------------
 
         Dim zt As New CapaUtil.zTableAdapter
@@ -100,7 +100,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -117,7 +117,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -134,7 +134,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -151,7 +151,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -168,7 +168,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -180,7 +180,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendLine("LA FAMILIA POR DEFECTO ES 0. IMPOSIBLE REALIZAR LA IMPORTACIÓN.")
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -190,7 +190,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendFormat("LA FAMILIA ESPECIFICADA: {0} NO EXISTE. IMPOSIBLE REALIZAR LA IMPORTACIÓN." & vbNewLine, lFamArticulos)
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -200,7 +200,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendLine("LA SUBFAMILIA POR DEFECTO ES 0. IMPOSIBLE REALIZAR LA IMPORTACIÓN.")
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -210,7 +210,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendFormat("LA SUBFAMILIA ESPECIFICADA: {0} NO EXISTE. IMPOSIBLE REALIZAR LA IMPORTACIÓN." & vbNewLine, lSubfamArticulos)
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -220,7 +220,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendLine("EL DEPARTAMENTO POR DEFECTO ES 0. IMPOSIBLE REALIZAR LA IMPORTACIÓN.")
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -230,7 +230,7 @@ Partial Public Class ImportProcessor4
             If lRapport Then
                 sb.AppendFormat("EL DEPARTAMENTO ESPECIFICADO: {0} NO EXISTE. IMPOSIBLE REALIZAR LA IMPORTACIÓN." & vbNewLine, lDeptoArticulos)
 
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
             Exit Sub
         End If
@@ -242,7 +242,7 @@ Partial Public Class ImportProcessor4
         ' Loaded once for all article files. It maps the supplier family code in
         ' Familia_ZensalixAlimentacio to the shop's family Codigo.
         zta.FillMasivo(dt_familias, "Codigo,Familia_ZensalixAlimentacio", "Familias", "", "Codigo", True, True, "")
-        Dim lArticulos As Collections.ObjectModel.ReadOnlyCollection(Of String) = MyInstances.Runtime2.FileSystem.GetFiles(lRutaArticulos, FileIO.SearchOption.SearchTopLevelOnly, "vrcprccto*.*")
+        Dim lArticulos As Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(lRutaArticulos, FileIO.SearchOption.SearchTopLevelOnly, "vrcprccto*.*")
         ' All price files are read before any article file, because the article step takes prices
         ' only from hash_prices. Prices live only in memory for this run, so an article whose
         ' price file was renamed in an earlier run finds no price and is skipped.
@@ -256,7 +256,7 @@ Partial Public Class ImportProcessor4
                 If lRapport Then
                     sb.AppendFormat("EL FICHERO DE PRECIOS: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO." & vbNewLine, recFicheroPrecios)
 
-                    MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                    My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                 End If
                 Continue For
             End Try
@@ -288,11 +288,11 @@ Partial Public Class ImportProcessor4
                 End If
             Next
             ' The "z" prefix keeps the file out of the "vrcprccto*.*" search on later runs.
-            MyInstances.Runtime2.FileSystem.RenameFile(recFicheroPrecios, "z" & MyInstances.Runtime2.FileSystem.GetName(recFicheroPrecios))
+            My.Computer.FileSystem.RenameFile(recFicheroPrecios, "z" & My.Computer.FileSystem.GetName(recFicheroPrecios))
         Next
 
         'Leer archivos ARTICULOS VRCRCTO###
-        Dim lArticulos_vrcrcto As Collections.ObjectModel.ReadOnlyCollection(Of String) = MyInstances.Runtime2.FileSystem.GetFiles(lRutaArticulos, FileIO.SearchOption.SearchTopLevelOnly, "vrcrefcto*.*")
+        Dim lArticulos_vrcrcto As Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(lRutaArticulos, FileIO.SearchOption.SearchTopLevelOnly, "vrcrefcto*.*")
         Dim campo_descripcion As Integer = 44
         For Each fs_Articulos In lArticulos_vrcrcto
 
@@ -303,7 +303,7 @@ Partial Public Class ImportProcessor4
                 If lRapport Then
                     sb.AppendFormat("EL FICHERO DE ARTÍCULOS: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO." & vbNewLine, fs_Articulos)
 
-                    MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                    My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                 End If
                 Continue For
             End Try
@@ -325,7 +325,7 @@ Partial Public Class ImportProcessor4
                                 If lRapport Then
                                     sb.AppendFormat("IVA INCORRECTO: {0}" & vbNewLine, arrlinea)
 
-                                    MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                                    My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                                 End If
 
                             Else
@@ -382,7 +382,7 @@ Partial Public Class ImportProcessor4
                                         Else
                                             If lRapport Then
                                                 sb.AppendFormat("PARA EL ARTÍCULO CON CÓDIGO {0} NO SE HA ENCONTRADO SU PRECIO >>> {1}" & vbCrLf, codigo_articulo, arrlinea)
-                                                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                                                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                                             End If
                                             Continue For
                                         End If
@@ -435,7 +435,7 @@ Partial Public Class ImportProcessor4
                                     Else
                                         If lRapport Then
                                             sb.AppendFormat("PARA EL ARTÍCULO CON CÓDIGO {0} NO SE HA ENCONTRADO SU PRECIO >>> {1}" & vbCrLf, codigo_articulo, arrlinea)
-                                            MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                                            My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                                         End If
                                         Continue For
                                     End If
@@ -503,15 +503,15 @@ Partial Public Class ImportProcessor4
                     End If
                 End If
             Next
-            MyInstances.Runtime2.FileSystem.RenameFile(fs_Articulos, "z" & MyInstances.Runtime2.FileSystem.GetName(fs_Articulos))
+            My.Computer.FileSystem.RenameFile(fs_Articulos, "z" & My.Computer.FileSystem.GetName(fs_Articulos))
         Next
 
-        Dim lAlternativos As Collections.ObjectModel.ReadOnlyCollection(Of String) = MyInstances.Runtime2.FileSystem.GetFiles(lRutaArticulos, FileIO.SearchOption.SearchTopLevelOnly, "vrceancto*.*")
+        Dim lAlternativos As Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(lRutaArticulos, FileIO.SearchOption.SearchTopLevelOnly, "vrceancto*.*")
         ' With no alternative-code files the method ends here. The report is written now because
         ' the final write at the end is not reached.
         If lAlternativos.Count = 0 Then
             If lRapport Then
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
             End If
 
             Exit Sub
@@ -525,7 +525,7 @@ Partial Public Class ImportProcessor4
                 If lRapport Then
                     sb.AppendFormat("EL FICHERO DE CÓDIGOS ALTERNATIVOS: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO." & vbNewLine, fs_alternativo)
 
-                    MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                    My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                 End If
                 Continue For
             End Try
@@ -544,7 +544,7 @@ Partial Public Class ImportProcessor4
                         If codigo_articulo <= 0 Then
                             If lRapport Then
                                 sb.AppendFormat("EL CÓDIGO PRINCIPAL {0} ES INCORRECTO >>> {1}" & vbCrLf, codigo_articulo, arrlinea_altern)
-                                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                             End If
                             Continue For
                         End If
@@ -552,7 +552,7 @@ Partial Public Class ImportProcessor4
                         If cod_alternativo <= 0 Then
                             If lRapport Then
                                 sb.AppendFormat("EL CÓDIGO ALTERNATIVO {0} ES INCORRECTO >>> {1}" & vbCrLf, cod_alternativo, arrlinea_altern)
-                                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                             End If
                             Continue For
                         End If
@@ -561,7 +561,7 @@ Partial Public Class ImportProcessor4
                         If codigo_articulo = cod_alternativo Then
                             If lRapport Then
                                 sb.AppendFormat("EL CÓDIGO PRINCIPAL {0} ES IGUAL AL ALTERNATIVO >>> {1}" & vbCrLf, codigo_articulo, arrlinea_altern)
-                                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                             End If
                             Continue For
                         End If
@@ -571,7 +571,7 @@ Partial Public Class ImportProcessor4
                         If encontrado Then
                             If lRapport Then
                                 sb.AppendFormat("EL CÓDIGO ALTERNATIVO {0} YA EXISTE COMO CÓDIGO PRINCIPAL >>> {1}" & vbCrLf, cod_alternativo, arrlinea_altern)
-                                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+                                My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
                             End If
                             Continue For
                         End If
@@ -636,11 +636,11 @@ Partial Public Class ImportProcessor4
                     End If
                 End If
             Next
-            MyInstances.Runtime2.FileSystem.RenameFile(fs_alternativo, "z" & MyInstances.Runtime2.FileSystem.GetName(fs_alternativo))
+            My.Computer.FileSystem.RenameFile(fs_alternativo, "z" & My.Computer.FileSystem.GetName(fs_alternativo))
         Next
 
         If lRapport Then
-            MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
+            My.Computer.FileSystem.WriteAllText(lFicheroRapport, sb.ToString, False)
         End If
     End Sub
 
@@ -657,7 +657,7 @@ Partial Public Class ImportProcessor4
         Dim lAlbaCAlmacen As Decimal = params.AlbaCAlmacen
 
         ' A missing folder ends this step silently, with no report even when lRapport is set.
-        If Not MyInstances.Runtime2.FileSystem.DirectoryExists(lRutaAlbaC) Then Exit Sub
+        If Not My.Computer.FileSystem.DirectoryExists(lRutaAlbaC) Then Exit Sub
         '---------------------------------------
 
         Dim zt As New CapaUtil.zTableAdapter
@@ -693,7 +693,7 @@ Partial Public Class ImportProcessor4
         If Not encontrado Then
             If lRapport Then
                 eltxt += String.Format("EL PROVEEDOR ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", lAlbaCProveedor) & vbCrLf
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
             End If
             Exit Sub
         End If
@@ -704,7 +704,7 @@ Partial Public Class ImportProcessor4
         If Not encontrado Then
             If lRapport Then
                 eltxt += String.Format("EL ALMACÉN ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", lAlbaCAlmacen) & vbCrLf
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
             End If
             Exit Sub
         End If
@@ -724,7 +724,7 @@ Partial Public Class ImportProcessor4
         Else
             If lRapport Then
                 eltxt += String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
             End If
             Exit Sub
         End If
@@ -740,7 +740,7 @@ Partial Public Class ImportProcessor4
         Else
             If lRapport Then
                 eltxt += String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
             End If
             Exit Sub
         End If
@@ -756,7 +756,7 @@ Partial Public Class ImportProcessor4
         Else
             If lRapport Then
                 eltxt += String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
             End If
             Exit Sub
         End If
@@ -772,7 +772,7 @@ Partial Public Class ImportProcessor4
         Else
             If lRapport Then
                 eltxt += String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
             End If
             Exit Sub
         End If
@@ -788,12 +788,12 @@ Partial Public Class ImportProcessor4
         Else
             If lRapport Then
                 eltxt += String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+                My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
             End If
             Exit Sub
         End If
 
-        Dim lArchivos As Collections.ObjectModel.ReadOnlyCollection(Of String) = MyInstances.Runtime2.FileSystem.GetFiles(lRutaAlbaC, FileIO.SearchOption.SearchTopLevelOnly, "envfradis*.*")
+        Dim lArchivos As Collections.ObjectModel.ReadOnlyCollection(Of String) = My.Computer.FileSystem.GetFiles(lRutaAlbaC, FileIO.SearchOption.SearchTopLevelOnly, "envfradis*.*")
         Dim Campo_FechaDocumento As Integer = 4
         Dim Campo_Descripcion As Integer = 15
         For Each recFichero In lArchivos
@@ -804,7 +804,7 @@ Partial Public Class ImportProcessor4
             Catch ex As Exception
                 If lRapport Then
                     eltxt += String.Format("EL FICHERO DE ALBARANES DE COMPRA: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", recFichero) & vbCrLf
-                    MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+                    My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
                 End If
 
                 ContErroresFichero = True
@@ -1030,11 +1030,11 @@ Partial Public Class ImportProcessor4
             ' The "z" prefix takes the file out of the "envfradis*.*" search, so it is not
             ' imported again. This runs whether or not the note was saved, except after the two
             ' Continue For jumps above.
-            MyInstances.Runtime2.FileSystem.RenameFile(recFichero, "z" & MyInstances.Runtime2.FileSystem.GetName(recFichero))
+            My.Computer.FileSystem.RenameFile(recFichero, "z" & My.Computer.FileSystem.GetName(recFichero))
         Next
 
         If lRapport Then
-            MyInstances.Runtime2.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
+            My.Computer.FileSystem.WriteAllText(lFicheroRapport, eltxt, False)
         End If
     End Sub
 

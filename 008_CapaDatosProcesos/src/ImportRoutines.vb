@@ -21,7 +21,7 @@ Partial Public Class ImportRoutines
         Dim overwriteArticles As Boolean = config.SobreArticulos
 
         ' When the folder does not exist the method does nothing and writes no report.
-        If MyInstances.Runtime2.FileSystem.DirectoryExists(articlesPath) Then
+        If My.Computer.FileSystem.DirectoryExists(articlesPath) Then
             Dim vatAdapter As New CapaUtil.zTableAdapter()
             Dim alternativesAdapter As New CapaUtil.zTableAdapter()
             Dim content As String
@@ -72,7 +72,7 @@ Partial Public Class ImportRoutines
             Else
                 If writeReport Then
                     report.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
                 Exit Sub
             End If
@@ -88,7 +88,7 @@ Partial Public Class ImportRoutines
             Else
                 If writeReport Then
                     report.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
                 Exit Sub
             End If
@@ -104,7 +104,7 @@ Partial Public Class ImportRoutines
             Else
                 If writeReport Then
                     report.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
                 Exit Sub
             End If
@@ -120,7 +120,7 @@ Partial Public Class ImportRoutines
             Else
                 If writeReport Then
                     report.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
                 Exit Sub
             End If
@@ -136,7 +136,7 @@ Partial Public Class ImportRoutines
             Else
                 If writeReport Then
                     report.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
                 Exit Sub
             End If
@@ -152,7 +152,7 @@ Partial Public Class ImportRoutines
             Else
                 If writeReport Then
                     report.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
                 Exit Sub
             End If
@@ -168,7 +168,7 @@ Partial Public Class ImportRoutines
             Else
                 If writeReport Then
                     report.AppendLine("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
                 Exit Sub
             End If
@@ -179,32 +179,32 @@ Partial Public Class ImportRoutines
             If defaultFamily <= 0 Then
                 If writeReport Then
                     report.AppendLine("LA FAMILIA POR DEFECTO ES 0. IMPOSIBLE REALIZAR LA IMPORTACIÓN.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
             ElseIf Not (New FamilyLookup()).Leer(New Object() {defaultFamily}) Then
                 If writeReport Then
                     report.AppendFormat("LA FAMILIA ESPECIFICADA: {0} NO EXISTE. IMPOSIBLE REALIZAR LA IMPORTACIÓN." & vbCrLf, defaultFamily)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
             ElseIf defaultSubfamily <= 0 Then
                 If writeReport Then
                     report.AppendLine("LA SUBFAMILIA POR DEFECTO ES 0. IMPOSIBLE REALIZAR LA IMPORTACIÓN.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
             ElseIf Not (New SubfamilyLookup()).Leer(New Object() {defaultSubfamily}) Then
                 If writeReport Then
                     report.AppendFormat("LA SUBFAMILIA ESPECIFICADA: {0} NO EXISTE. IMPOSIBLE REALIZAR LA IMPORTACIÓN." & vbCrLf, defaultSubfamily)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
             ElseIf defaultDepartment <= 0 Then
                 If writeReport Then
                     report.AppendLine("EL DEPARTAMENTO POR DEFECTO ES 0. IMPOSIBLE REALIZAR LA IMPORTACIÓN.")
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
             ElseIf Not (New DepartmentLookup(False, False)).Leer(New Object() {defaultDepartment}) Then
                 If writeReport Then
                     report.AppendFormat("EL DEPARTAMENTO ESPECIFICADO: {0} NO EXISTE. IMPOSIBLE REALIZAR LA IMPORTACIÓN." & vbCrLf, defaultDepartment)
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                 End If
             Else
                 familiesTable = New CapaDatos_Stocks.DsFamilias.FamiliasDataTable()
@@ -214,7 +214,7 @@ Partial Public Class ImportRoutines
                 ' Familia_ZensalixAlimentacio to the local family Codigo.
                 familiesAdapter.FillMasivo(familiesTable, "Codigo,Familia_ZensalixAlimentacio", "Familias", "", "Codigo", True, True, "")
 
-                priceFiles = MyInstances.Runtime2.FileSystem.GetFiles(articlesPath, FileIO.SearchOption.SearchTopLevelOnly, "vrcprccto*.*")
+                priceFiles = My.Computer.FileSystem.GetFiles(articlesPath, FileIO.SearchOption.SearchTopLevelOnly, "vrcprccto*.*")
                 For Each fileName In priceFiles
                     Try
                         ' Read with code page 1252. A failure skips the file without renaming it.
@@ -222,7 +222,7 @@ Partial Public Class ImportRoutines
                     Catch ex As Exception
                         If writeReport Then
                             report.AppendFormat("EL FICHERO DE PRECIOS: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO." & vbCrLf, fileName)
-                            MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                            My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                         End If
                         Continue For
                     End Try
@@ -256,10 +256,10 @@ Partial Public Class ImportRoutines
                     ' The "z" prefix takes the file out of the "vrcprccto*" pattern, so the next
                     ' run does not read it again. Only files that were read get renamed. A file
                     ' that failed to read keeps its name and is tried again next time.
-                    MyInstances.Runtime2.FileSystem.RenameFile(fileName, "z" & MyInstances.Runtime2.FileSystem.GetName(fileName))
+                    My.Computer.FileSystem.RenameFile(fileName, "z" & My.Computer.FileSystem.GetName(fileName))
                 Next
 
-                articleFiles = MyInstances.Runtime2.FileSystem.GetFiles(articlesPath, FileIO.SearchOption.SearchTopLevelOnly, "vrcrefcto*.*")
+                articleFiles = My.Computer.FileSystem.GetFiles(articlesPath, FileIO.SearchOption.SearchTopLevelOnly, "vrcrefcto*.*")
                 ' GetUpperBound >= 44 means at least 45 fields, that is 44 pipes, because field 44
                 ' is read below.
                 minFields = 44
@@ -269,7 +269,7 @@ Partial Public Class ImportRoutines
                     Catch ex As Exception
                         If writeReport Then
                             report.AppendFormat("EL FICHERO DE ARTÍCULOS: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO." & vbCrLf, fileName)
-                            MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                            My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                         End If
                         Continue For
                     End Try
@@ -287,7 +287,7 @@ Partial Public Class ImportRoutines
                                 If fields(6) <> "B" And fields(6) <> "M" And fields(6) <> "A" And fields(6) <> "E" And fields(6) <> "X" And fields(6) <> "G" And fields(6) <> "H" Then
                                     If writeReport Then
                                         report.AppendFormat("IVA INCORRECTO: {0}" & vbCrLf, line)
-                                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                                        My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                                     End If
                                 Else
                                     articleCode = CDec(fields(2))
@@ -354,7 +354,7 @@ Partial Public Class ImportRoutines
                                             Else
                                                 If writeReport Then
                                                     report.AppendFormat("PARA EL ARTÍCULO CON CÓDIGO {0} NO SE HA ENCONTRADO SU PRECIO >>> {1}" & vbCrLf, articleCode, line)
-                                                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                                                    My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                                                 End If
                                                 Continue For
                                             End If
@@ -396,7 +396,7 @@ Partial Public Class ImportRoutines
                                         Else
                                             If writeReport Then
                                                 report.AppendFormat("PARA EL ARTÍCULO CON CÓDIGO {0} NO SE HA ENCONTRADO SU PRECIO >>> {1}" & vbCrLf, articleCode, line)
-                                                MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                                                My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                                             End If
                                             Continue For
                                         End If
@@ -470,15 +470,15 @@ Partial Public Class ImportRoutines
                         End If
                     Next
                     ' Same "z" prefix as the price files, so the article file is not read again.
-                    MyInstances.Runtime2.FileSystem.RenameFile(fileName, "z" & MyInstances.Runtime2.FileSystem.GetName(fileName))
+                    My.Computer.FileSystem.RenameFile(fileName, "z" & My.Computer.FileSystem.GetName(fileName))
                 Next
 
-                alternativeFiles = MyInstances.Runtime2.FileSystem.GetFiles(articlesPath, FileIO.SearchOption.SearchTopLevelOnly, "vrceancto*.*")
+                alternativeFiles = My.Computer.FileSystem.GetFiles(articlesPath, FileIO.SearchOption.SearchTopLevelOnly, "vrceancto*.*")
                 ' The report is written on both branches, so the final text always reaches the
                 ' file when a report is wanted.
                 If alternativeFiles.Count = 0 Then
                     If writeReport Then
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                     End If
                 Else
                     For Each fileName In alternativeFiles
@@ -487,7 +487,7 @@ Partial Public Class ImportRoutines
                         Catch ex As Exception
                             If writeReport Then
                                 report.AppendFormat("EL FICHERO DE CÓDIGOS ALTERNATIVOS: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO." & vbCrLf, fileName)
-                                MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                                My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                             End If
                             Continue For
                         End Try
@@ -506,22 +506,22 @@ Partial Public Class ImportRoutines
                                     If articleCode <= 0 Then
                                         If writeReport Then
                                             report.AppendFormat("EL CÓDIGO PRINCIPAL {0} ES INCORRECTO >>> {1}" & vbCrLf, articleCode, line)
-                                            MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                                            My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                                         End If
                                     ElseIf alternativeCode <= 0 Then
                                         If writeReport Then
                                             report.AppendFormat("EL CÓDIGO ALTERNATIVO {0} ES INCORRECTO >>> {1}" & vbCrLf, alternativeCode, line)
-                                            MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                                            My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                                         End If
                                     ElseIf articleCode = alternativeCode Then
                                         If writeReport Then
                                             report.AppendFormat("EL CÓDIGO PRINCIPAL {0} ES IGUAL AL ALTERNATIVO >>> {1}" & vbCrLf, articleCode, line)
-                                            MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                                            My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                                         End If
                                     ElseIf mainArticle.Leer(New Object() {alternativeCode}) Then
                                         If writeReport Then
                                             report.AppendFormat("EL CÓDIGO ALTERNATIVO {0} YA EXISTE COMO CÓDIGO PRINCIPAL >>> {1}" & vbCrLf, alternativeCode, line)
-                                            MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                                            My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                                         End If
                                     Else
                                         ' Codigo_Alternativo is compared as text, matching the
@@ -574,10 +574,10 @@ Partial Public Class ImportRoutines
                                 End If
                             End If
                         Next
-                        MyInstances.Runtime2.FileSystem.RenameFile(fileName, "z" & MyInstances.Runtime2.FileSystem.GetName(fileName))
+                        My.Computer.FileSystem.RenameFile(fileName, "z" & My.Computer.FileSystem.GetName(fileName))
                     Next
                     If writeReport Then
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report.ToString(), False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report.ToString(), False)
                     End If
                 End If
             End If
@@ -601,7 +601,7 @@ Partial Public Class ImportRoutines
         defaultSupplier = config.AlbaCProveedor
         defaultWarehouse = config.AlbaCAlmacen
 
-        If MyInstances.Runtime2.FileSystem.DirectoryExists(deliveryNotesPath) Then
+        If My.Computer.FileSystem.DirectoryExists(deliveryNotesPath) Then
             Dim content, line As String
             Dim lines(), fields() As String
             Dim lineIndex As Integer
@@ -625,12 +625,12 @@ Partial Public Class ImportRoutines
             If Not (New SupplierReader()).Leer(New Object() {defaultSupplier}) Then
                 If writeReport Then
                     report &= String.Format("EL PROVEEDOR ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", defaultSupplier) & vbCrLf
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                 End If
             ElseIf Not (New WarehouseLookup()).Leer(New Object() {defaultWarehouse}) Then
                 If writeReport Then
                     report &= String.Format("EL ALMACÉN ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", defaultWarehouse) & vbCrLf
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                 End If
             Else
                 vatAdapter.Fill(vatTable, "*", "Iva", "", "Codigo", False, True, "")
@@ -657,7 +657,7 @@ Partial Public Class ImportRoutines
                 Else
                     If writeReport Then
                         report &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                     End If
                     Exit Sub
                 End If
@@ -674,7 +674,7 @@ Partial Public Class ImportRoutines
                 Else
                     If writeReport Then
                         report &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                     End If
                     Exit Sub
                 End If
@@ -691,7 +691,7 @@ Partial Public Class ImportRoutines
                 Else
                     If writeReport Then
                         report &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                     End If
                     Exit Sub
                 End If
@@ -708,7 +708,7 @@ Partial Public Class ImportRoutines
                 Else
                     If writeReport Then
                         report &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                     End If
                     Exit Sub
                 End If
@@ -725,7 +725,7 @@ Partial Public Class ImportRoutines
                 Else
                     If writeReport Then
                         report &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                     End If
                     Exit Sub
                 End If
@@ -742,7 +742,7 @@ Partial Public Class ImportRoutines
                 Else
                     If writeReport Then
                         report &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                     End If
                     Exit Sub
                 End If
@@ -759,12 +759,12 @@ Partial Public Class ImportRoutines
                 Else
                     If writeReport Then
                         report &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbCrLf
-                        MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                     End If
                     Exit Sub
                 End If
 
-                files = MyInstances.Runtime2.FileSystem.GetFiles(deliveryNotesPath, FileIO.SearchOption.SearchTopLevelOnly, "envfradis*.*")
+                files = My.Computer.FileSystem.GetFiles(deliveryNotesPath, FileIO.SearchOption.SearchTopLevelOnly, "envfradis*.*")
                 ' A header needs 5 fields because index 4 is read, and a line needs 16 because
                 ' index 15 is read. For example, "CAB" needs at least 4 pipes and "LIN" at least
                 ' 15.
@@ -778,7 +778,7 @@ Partial Public Class ImportRoutines
                     Catch ex As Exception
                         If writeReport Then
                             report &= String.Format("EL FICHERO DE ALBARANES DE COMPRA: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", fileName) & vbCrLf
-                            MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                            My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                         End If
                         ' Continue For skips the rename, so an unreadable file is retried next
                         ' run.
@@ -984,12 +984,12 @@ Partial Public Class ImportRoutines
                     ' This is also reached after a header error and after a failed Grabar, so
                     ' those files are renamed and not retried. Only a read failure or the
                     ' validation failure above keeps the original name.
-                    MyInstances.Runtime2.FileSystem.RenameFile(fileName, "z" & MyInstances.Runtime2.FileSystem.GetName(fileName))
+                    My.Computer.FileSystem.RenameFile(fileName, "z" & My.Computer.FileSystem.GetName(fileName))
                 Next
                 If writeReport Then
                     ' This single write replaces the file, so any report written earlier to the
                     ' same path is lost.
-                    MyInstances.Runtime2.FileSystem.WriteAllText(reportFile, report, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, report, False)
                 End If
             End If
         End If

@@ -82,8 +82,8 @@ Public Class PosExportWriter
 
                     ' Any existing file is removed first, so the new file holds only this run's
                     ' records.
-                    If MyInstances.Runtime2.FileSystem.FileExists(nombreFich) Then
-                        MyInstances.Runtime2.FileSystem.DeleteFile(nombreFich)
+                    If My.Computer.FileSystem.FileExists(nombreFich) Then
+                        My.Computer.FileSystem.DeleteFile(nombreFich)
                     End If
 
                     flujo = New FileStream(nombreFich, FileMode.Create)
@@ -378,8 +378,8 @@ Public Class PosExportWriter
 
                     End If
 
-                    If MyInstances.Runtime2.FileSystem.FileExists(nombreFich) Then
-                        MyInstances.Runtime2.FileSystem.DeleteFile(nombreFich)
+                    If My.Computer.FileSystem.FileExists(nombreFich) Then
+                        My.Computer.FileSystem.DeleteFile(nombreFich)
                     End If
 
                     flujo = New FileStream(nombreFich, FileMode.Create)
@@ -547,8 +547,8 @@ Public Class PosExportWriter
 
                     End If
 
-                    If MyInstances.Runtime2.FileSystem.FileExists(nombreFich) Then
-                        MyInstances.Runtime2.FileSystem.DeleteFile(nombreFich)
+                    If My.Computer.FileSystem.FileExists(nombreFich) Then
+                        My.Computer.FileSystem.DeleteFile(nombreFich)
                     End If
 
 

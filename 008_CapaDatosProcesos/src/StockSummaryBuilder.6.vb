@@ -317,7 +317,7 @@ Partial Public Class StockSummaryBuilder
         logPath = logFile.Trim
 
         'el archivo no existe
-        If MyInstances.Runtime2.FileSystem.FileExists(filePath) = False Then
+        If My.Computer.FileSystem.FileExists(filePath) = False Then
             hasErrors = True
             If writeLog = True Then
                 messageText = String.Format(Traducs.Traducs.Traduc(8752), filePath)
@@ -374,7 +374,7 @@ Partial Public Class StockSummaryBuilder
 
         End Select
 
-        fileText = MyInstances.Runtime2.FileSystem.ReadAllText(filePath)
+        fileText = My.Computer.FileSystem.ReadAllText(filePath)
 
         Select Case fileFormat
 
@@ -761,7 +761,7 @@ Partial Public Class StockSummaryBuilder
 
             Case 2 'Borrar archivo
                 Try
-                    MyInstances.Runtime2.FileSystem.DeleteFile(filePath)
+                    My.Computer.FileSystem.DeleteFile(filePath)
                 Catch deleteError As Exception
                     hasErrors = True
                     WriteLogLine(logPath, deleteError.Message)
@@ -771,12 +771,12 @@ Partial Public Class StockSummaryBuilder
                 ' The new name is "F", a yyyyMMdd-HHmmss timestamp and "-" placed before the
                 ' original file name, so "stock.txt" becomes "F<timestamp>-stock.txt".
                 Dim prefix As String = "F" & Now.ToString("yyyyMMdd-HHmmss") & "-"
-                Dim fileName As String = MyInstances.Runtime2.FileSystem.GetName(filePath)
+                Dim fileName As String = My.Computer.FileSystem.GetName(filePath)
                 Dim newName As String = prefix & fileName
                 Dim targetPath As String = filePath.Replace(fileName, newName)
                 Try
                     ' Overwrite is True, so an existing file with the target name is replaced.
-                    MyInstances.Runtime2.FileSystem.MoveFile(filePath, targetPath, True)
+                    My.Computer.FileSystem.MoveFile(filePath, targetPath, True)
                 Catch moveError As Exception
                     hasErrors = True
                     WriteLogLine(logPath, moveError.Message)
