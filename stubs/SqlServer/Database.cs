@@ -12,11 +12,13 @@ namespace SqlServerStandIn
     public class Database
     {
         public readonly Options Options;
+        /// <summary>The database's name, its schema file and its SQLite file.</summary>
+        public readonly string Name, SchemaFile, DataFile;
         volatile HashSet<string> _textColumns = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
         volatile HashSet<string> _otherColumns = new HashSet<string>(StringComparer.OrdinalIgnoreCase);
-        public Database(Options o) { Options = o; }
+        public Database(Options o, string name, string schemaFile, string dataFile) { Options = o; Name = name; SchemaFile = schemaFile; DataFile = dataFile; }
 
-        public string ConnectionString => new SqliteConnectionStringBuilder { DataSource = Options.DataFile, Mode = SqliteOpenMode.ReadWriteCreate, Pooling = false, DefaultTimeout = 30 }.ToString();
+        public string ConnectionString => new SqliteConnectionStringBuilder { DataSource = DataFile, Mode = SqliteOpenMode.ReadWriteCreate, Pooling = false, DefaultTimeout = 30 }.ToString();
 
         static readonly string[] Views =
         {
@@ -27,6 +29,7 @@ namespace SqlServerStandIn
             "CREATE VIEW sys_views AS SELECT name, rowid AS object_id, 'V' AS type, 1 AS schema_id FROM sqlite_master WHERE type = 'view'",
             "CREATE VIEW sys_columns AS SELECT m.rowid AS object_id, p.name AS name, p.cid + 1 AS column_id FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view')",
             "CREATE VIEW sys_indexes AS SELECT m.tbl_name AS table_name, m.name AS name, m.rowid AS index_id, (SELECT rowid FROM sqlite_master t WHERE t.name = m.tbl_name AND t.type = 'table') AS object_id FROM sqlite_master m WHERE m.type = 'index'",
+            "CREATE VIEW sys_databases AS SELECT column1 AS name, column2 AS database_id FROM (VALUES {dbs})",
             "CREATE VIEW INFORMATION_SCHEMA_TABLES AS SELECT '{db}' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, name AS TABLE_NAME, CASE type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%'",
             "CREATE VIEW INFORMATION_SCHEMA_COLUMNS AS SELECT '{db}' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name AS TABLE_NAME, p.name AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.dflt_value AS COLUMN_DEFAULT, CASE WHEN p.\"notnull\" THEN 'NO' ELSE 'YES' END AS IS_NULLABLE, lower(CASE WHEN instr(p.type, '(') > 0 THEN substr(p.type, 1, instr(p.type, '(') - 1) ELSE p.type END) AS DATA_TYPE, CASE WHEN instr(p.type, '(') > 0 AND lower(p.type) LIKE '%char%' THEN CAST(substr(p.type, instr(p.type, '(') + 1) AS INTEGER) END AS CHARACTER_MAXIMUM_LENGTH FROM sqlite_master m, pragma_table_info(m.name) p WHERE m.type IN ('table','view') AND m.name NOT LIKE 'sqlite_%'",
         };
@@ -39,15 +42,15 @@ namespace SqlServerStandIn
                 c.Open();
                 using (var cmd = c.CreateCommand()) { cmd.CommandText = "PRAGMA journal_mode=WAL"; cmd.ExecuteNonQuery(); }
                 foreach (var v in Views)
-                    using (var cmd = c.CreateCommand()) { cmd.CommandText = v.Replace("{db}", Options.Database); cmd.ExecuteNonQuery(); }
+                    using (var cmd = c.CreateCommand()) { cmd.CommandText = v.Replace("{db}", Name).Replace("{dbs}", DatabaseList()); cmd.ExecuteNonQuery(); }
             }
             RefreshSchema();
-            if (Options.SchemaFile != null)
+            if (SchemaFile != null)
             {
                 int errors = 0;
                 using (var e = new Engine(this, 1))
                 {
-                    foreach (var batch in Regex.Split(File.ReadAllText(Options.SchemaFile), @"^\s*GO\s*$", RegexOptions.Multiline | RegexOptions.IgnoreCase))
+                    foreach (var batch in Regex.Split(File.ReadAllText(SchemaFile), @"^\s*GO\s*$", RegexOptions.Multiline | RegexOptions.IgnoreCase))
                     {
                         if (batch.Trim().Length == 0) continue;
                         var w = new TokenWriter();
@@ -59,9 +62,19 @@ namespace SqlServerStandIn
             }
         }
 
+        /// <summary>The rows of sys.databases: master and the databases this server holds.</summary>
+        string DatabaseList()
+        {
+            var names = new List<string> { "master" };
+            foreach (var d in Options.Databases) names.Add(d.Name);
+            var rows = new List<string>();
+            for (int i = 0; i < names.Count; i++) rows.Add("('" + names[i].Replace("'", "''") + "', " + (i + 1) + ")");
+            return string.Join(", ", rows);
+        }
+
         public void Delete()
         {
-            foreach (var f in new[] { Options.DataFile, Options.DataFile + "-wal", Options.DataFile + "-shm" })
+            foreach (var f in new[] { DataFile, DataFile + "-wal", DataFile + "-shm" })
                 try { if (File.Exists(f)) File.Delete(f); } catch { }
         }
 

@@ -23,7 +23,7 @@ namespace SqlServerStandIn
             F("SYSDATETIME", a => ColType.DateText(DateTime.Now));
             F("GETUTCDATE", a => ColType.DateText(DateTime.UtcNow));
             F("NEWID", a => Guid.NewGuid().ToString().ToUpperInvariant());
-            F("DB_NAME", a => db.Options.Database);
+            F("DB_NAME", a => db.Name);
             F("HOST_NAME", a => Environment.MachineName);
             F("APP_NAME", a => "");
             F("SUSER_SNAME", a => db.Options.User);

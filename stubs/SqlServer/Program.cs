@@ -1,6 +1,7 @@
 // Stand-in for SQL Server (not the real product): entry point of a small TDS server on 127.0.0.1
 // that keeps its database in SQLite and creates the schema (db/TpvNet.sql) in a new database at start.
 using System;
+using System.Collections.Generic;
 using System.IO;
 using System.Net;
 using System.Net.Sockets;
@@ -23,11 +24,16 @@ namespace SqlServerStandIn
                     case "--user": opt.User = v; i++; break;
                     case "--password": opt.Password = v; i++; break;
                     case "--database": opt.Database = v; i++; break;
-                    case "--schema": opt.SchemaFile = v; i++; break;
+                    case "--schema":
+                        // --schema file (for --database) or --schema name=file (one more database)
+                        int eq = v.IndexOf('=');
+                        if (eq > 0 && v.IndexOfAny(new[] { '/', '\\' }) > eq) opt.Schemas.Add((v.Substring(0, eq), v.Substring(eq + 1)));
+                        else opt.SchemaFile = v;
+                        i++; break;
                     case "--file": opt.DataFile = v; i++; break;
                     case "--quiet": opt.Quiet = true; break;
                     default:
-                        Console.Error.WriteLine("usage: SqlServer --port N [--user U --password P] [--database TpvNet] [--schema db/TpvNet.sql] [--file data.db] [--quiet]");
+                        Console.Error.WriteLine("usage: SqlServer --port N [--user U --password P] [--database TpvNet] [--schema db/TpvNet.sql] [--schema Name=db/Other.sql ...] [--file data.db] [--quiet]");
                         return 2;
                 }
             }
@@ -35,15 +41,18 @@ namespace SqlServerStandIn
             if (opt.DataFile == null)
                 opt.DataFile = Path.Combine(Path.GetTempPath(), "sqlserver-standin-" + opt.Port + ".db");
 
-            var db = new Database(opt);
-            db.CreateNew();
+            opt.Databases.Add(new Database(opt, opt.Database, opt.SchemaFile, opt.DataFile));
+            foreach (var (name, file) in opt.Schemas)
+                opt.Databases.Add(new Database(opt, name, file, Path.ChangeExtension(opt.DataFile, null) + "-" + name + ".db"));
+            foreach (var d in opt.Databases) d.CreateNew();
+            var db = opt.Databases[0];
 
             var listener = new TcpListener(IPAddress.Loopback, opt.Port);
             listener.Start();
-            Console.WriteLine("SQL Server stand-in listening on 127.0.0.1," + opt.Port + " (database " + opt.Database + ")");
+            Console.WriteLine("SQL Server stand-in listening on 127.0.0.1," + opt.Port + " (databases " + string.Join(", ", opt.Databases.ConvertAll(d => d.Name)) + ")");
             Console.Out.Flush();
             // stopped with SIGTERM/SIGINT: the database file goes with it
-            Action<System.Runtime.InteropServices.PosixSignalContext> stop = c => { try { listener.Stop(); } catch { } db.Delete(); Environment.Exit(0); };
+            Action<System.Runtime.InteropServices.PosixSignalContext> stop = c => { try { listener.Stop(); } catch { } foreach (var d in opt.Databases) d.Delete(); Environment.Exit(0); };
             using var term = System.Runtime.InteropServices.PosixSignalRegistration.Create(System.Runtime.InteropServices.PosixSignal.SIGTERM, stop);
             using var intr = System.Runtime.InteropServices.PosixSignalRegistration.Create(System.Runtime.InteropServices.PosixSignal.SIGINT, stop);
             int spid = 50;
@@ -70,5 +79,15 @@ namespace SqlServerStandIn
         public string SchemaFile;
         public string DataFile;
         public bool Quiet;
+        /// <summary>More databases by name, each made from its schema file.</summary>
+        public List<(string Name, string File)> Schemas = new List<(string, string)>();
+        /// <summary>The databases held, the first (--database) the one a login without another gets.</summary>
+        public List<Database> Databases = new List<Database>();
+
+        public Database Find(string name)
+        {
+            if (name == "" || string.Equals(name, "master", StringComparison.OrdinalIgnoreCase)) return Databases[0];
+            return Databases.Find(d => string.Equals(d.Name, name, StringComparison.OrdinalIgnoreCase));
+        }
     }
 }

@@ -12,7 +12,7 @@ namespace SqlServerStandIn
     public class Session
     {
         readonly TcpClient _client;
-        readonly Database _db;
+        Database _db;
         readonly int _spid;
         TdsStream _tds;
         Engine _engine;
@@ -128,7 +128,8 @@ namespace SqlServerStandIn
                 _tds.WriteMessage(PacketType.Reply, w.ToArray(), _spid);
                 return false;
             }
-            if (database != "" && !string.Equals(database, opt.Database, StringComparison.OrdinalIgnoreCase) && !string.Equals(database, "master", StringComparison.OrdinalIgnoreCase))
+            var chosen = opt.Find(database);
+            if (chosen == null)
             {
                 w.Message(true, 4060, 1, 11, "Cannot open database \"" + database + "\" requested by the login. The login failed.", "STANDIN", 1);
                 w.Done(TokenWriter.TokDone, TokenWriter.DoneError, 0, 0);
@@ -136,6 +137,7 @@ namespace SqlServerStandIn
                 return false;
             }
             if (packetSize < 512 || packetSize > 32767) packetSize = 4096;
+            _db = chosen;
             _engine = new Engine(_db, _spid);
             w.EnvChange(1, database == "" ? opt.Database : database, "master");
             w.Message(false, 5701, 2, 0, "Changed database context to '" + (database == "" ? opt.Database : database) + "'.", "STANDIN", 1);
@@ -164,6 +166,23 @@ namespace SqlServerStandIn
             int p = SkipHeaders(d);
             string sql = Encoding.Unicode.GetString(d, p, d.Length - p);
             var w = new TokenWriter();
+            // USE name: the session goes on in that database
+            var use = System.Text.RegularExpressions.Regex.Match(sql, @"^\s*USE\s+\[?([^\]\s;]+)\]?\s*;?\s*$", System.Text.RegularExpressions.RegexOptions.IgnoreCase);
+            if (use.Success)
+            {
+                var to = _db.Options.Find(use.Groups[1].Value);
+                if (to == null) Engine.WriteError(w, 911, 16, "Database '" + use.Groups[1].Value + "' does not exist. Make sure that the name is entered correctly.", TokenWriter.TokDone, true);
+                else
+                {
+                    _engine.Dispose();
+                    _db = to;
+                    _engine = new Engine(_db, _spid);
+                    w.EnvChange(1, use.Groups[1].Value, "master");
+                    w.Done(TokenWriter.TokDone, 0, 0, 0);
+                }
+                _tds.WriteMessage(PacketType.Reply, w.ToArray(), _spid);
+                return;
+            }
             _engine.RunBatch(w, sql, new Dictionary<string, Param>(StringComparer.OrdinalIgnoreCase), false);
             _tds.WriteMessage(PacketType.Reply, w.ToArray(), _spid);
         }

@@ -42,7 +42,7 @@ namespace SqlServerStandIn
                 {
                     if (t[k].T.Equals("dbo", StringComparison.OrdinalIgnoreCase) && k + 2 < t.Count && t[k + 2].K != TK.Dot)
                     { t.RemoveRange(k, 2); k--; continue; }
-                    if (t[k].T.Equals(_db.Options.Database, StringComparison.OrdinalIgnoreCase) && k + 2 < t.Count)
+                    if (t[k].T.Equals(_db.Name, StringComparison.OrdinalIgnoreCase) && k + 2 < t.Count)
                     {
                         if (t[k + 2].K == TK.Dot) { t.RemoveRange(k, 3); k--; continue; }
                         if (t[k + 2].T.Equals("dbo", StringComparison.OrdinalIgnoreCase)) { t.RemoveRange(k, 4); k--; continue; }
