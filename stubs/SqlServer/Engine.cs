@@ -23,7 +23,9 @@ namespace SqlServerStandIn
         readonly Translator _tr;
         readonly Dictionary<string, Param> _vars = new Dictionary<string, Param>(StringComparer.OrdinalIgnoreCase);
         Dictionary<string, Param> _params;
-        bool _noCount, _fmtOnly;
+        bool _noCount, _fmtOnly, _noBrowseTable;
+        // the table and column each result column comes from (null for an expression), for browse information
+        List<(string table, string column)> _origins;
         int _tranCount;
         long _tranId;
         static long _tranSeq;
@@ -168,6 +170,7 @@ namespace SqlServerStandIn
                 case SetOptionStmt o:
                     if (o.Option == "NOCOUNT") _noCount = o.On;
                     else if (o.Option == "FMTONLY") _fmtOnly = o.On;
+                    else if (o.Option == "NO_BROWSETABLE") _noBrowseTable = o.On;
                     return;
                 case DeclareStmt d:
                     foreach (var v in d.Vars)
@@ -248,7 +251,7 @@ namespace SqlServerStandIn
                 var res = Execute(sql, out long changes);
                 if (res != null)
                 {
-                    WriteResult(w, res.Value.names, res.Value.types, res.Value.rows);
+                    WriteResult(w, res.Value.names, res.Value.types, res.Value.rows, _noBrowseTable ? _origins : null);
                     w.Done(DoneToken, TokenWriter.DoneMore | InXact | (_noCount ? 0 : TokenWriter.DoneCount), 0xC1, res.Value.rows.Count);
                 }
                 else
@@ -347,12 +350,14 @@ namespace SqlServerStandIn
                     if (rc != raw.SQLITE_DONE) throw Error(rc);
                 }
                 var names = new List<string>(); var types = new List<ColType>();
+                _origins = new List<(string, string)>();
                 for (int i = 0; i < nc; i++)
                 {
                     string name = raw.sqlite3_column_name(st, i).utf8_to_string() ?? "";
                     string decl = raw.sqlite3_column_decltype(st, i).utf8_to_string();
                     string table = raw.sqlite3_column_table_name(st, i).utf8_to_string();
                     if (table == null && name.IndexOfAny(new[] { '(', ')', ' ', '*', '+', '-', '/', '\'', '|' }) >= 0) name = "";
+                    _origins.Add((table, table == null ? null : raw.sqlite3_column_origin_name(st, i).utf8_to_string()));
                     names.Add(name);
                     types.Add(ColType.FromDeclared(decl) ?? ColType.Infer(rows, i));
                 }
@@ -361,7 +366,39 @@ namespace SqlServerStandIn
             finally { raw.sqlite3_finalize(st); }
         }
 
-        static void WriteResult(TokenWriter w, List<string> names, List<ColType> types, List<object[]> rows)
+        /// <summary>SET NO_BROWSETABLE ON: TABNAME and COLINFO tokens name each column's base table,
+        /// column and key part, as a command builder reads them.</summary>
+        void WriteBrowseInfo(TokenWriter w, List<string> names, List<(string table, string column)> origins)
+        {
+            var tables = new List<string>();
+            foreach (var o in origins) if (o.table != null && !tables.Contains(o.table)) tables.Add(o.table);
+            var tn = new TokenWriter();
+            foreach (var t in tables) { tn.Byte(1); tn.USVarChar(t); }
+            w.Byte(0xA4); w.UShort(tn.Length); w.Bytes(tn.ToArray());
+            var ci = new TokenWriter();
+            for (int i = 0; i < origins.Count; i++)
+            {
+                var o = origins[i];
+                int table = o.table == null ? 0 : tables.IndexOf(o.table) + 1;
+                byte status = o.table == null ? (byte)0x04 : (byte)0;
+                if (o.table != null && IsKeyColumn(o.table, o.column)) status |= 0x08;
+                bool other = o.column != null && !string.Equals(o.column, names[i], StringComparison.Ordinal);
+                if (other) status |= 0x20;
+                ci.Byte((byte)(i + 1)); ci.Byte((byte)table); ci.Byte(status);
+                if (other) ci.BVarChar(o.column);
+            }
+            w.Byte(0xA5); w.UShort(ci.Length); w.Bytes(ci.ToArray());
+        }
+
+        bool IsKeyColumn(string table, string column)
+        {
+            if (raw.sqlite3_prepare_v2(_h, "SELECT pk FROM pragma_table_info(?1) WHERE name = ?2", out sqlite3_stmt st, out string tail) != raw.SQLITE_OK) return false;
+            raw.sqlite3_bind_text(st, 1, table); raw.sqlite3_bind_text(st, 2, column ?? "");
+            try { return raw.sqlite3_step(st) == raw.SQLITE_ROW && raw.sqlite3_column_int(st, 0) > 0; }
+            finally { raw.sqlite3_finalize(st); }
+        }
+
+        void WriteResult(TokenWriter w, List<string> names, List<ColType> types, List<object[]> rows, List<(string table, string column)> origins)
         {
             w.Byte(0x81);
             w.UShort(names.Count);
@@ -372,6 +409,7 @@ namespace SqlServerStandIn
                 types[i].WriteTypeInfo(w);
                 w.BVarChar(names[i]);
             }
+            if (origins != null && origins.Count == names.Count) WriteBrowseInfo(w, names, origins);
             foreach (var r in rows)
             {
                 w.Byte(0xD1);
