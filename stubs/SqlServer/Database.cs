@@ -1,5 +1,5 @@
-// Stand-in for SQL Server (not the real product): the SQLite file that holds the database, made new
-// at start from the schema (db/TpvNet.sql), with the catalogue views the code's checks read.
+// Stand-in for SQL Server (not the real product): the SQLite file that holds one database, made new
+// at start from its schema (db/TpvNet.sql, db/Cocina.sql …), with the catalogue views the code's checks read.
 using System;
 using System.Collections.Generic;
 using System.IO;

@@ -1,5 +1,6 @@
 // Stand-in for SQL Server (not the real product): entry point of a small TDS server on 127.0.0.1
-// that keeps its database in SQLite and creates the schema (db/TpvNet.sql) in a new database at start.
+// that keeps its databases in SQLite and creates each from its schema (db/TpvNet.sql, db/Cocina.sql …)
+// in a new database at start.
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -27,7 +28,8 @@ namespace SqlServerStandIn
                     case "--schema":
                         // --schema file (for --database) or --schema name=file (one more database)
                         int eq = v.IndexOf('=');
-                        if (eq > 0 && v.IndexOfAny(new[] { '/', '\\' }) > eq) opt.Schemas.Add((v.Substring(0, eq), v.Substring(eq + 1)));
+                        int slash = v.IndexOfAny(new[] { '/', '\\' });
+                        if (eq > 0 && (slash < 0 || slash > eq)) opt.Schemas.Add((v.Substring(0, eq), v.Substring(eq + 1)));
                         else opt.SchemaFile = v;
                         i++; break;
                     case "--file": opt.DataFile = v; i++; break;
