@@ -171,6 +171,16 @@ Public Class PerifericosTests
     End Sub
 
     <Fact>
+    Public Sub UnCobroDeCeroSeRechazaConUnErrorQueNoEstaVacio()
+        ' The guard returns Traduc(4021) as its error; callers read "" as a cobro done, so the text
+        ' of a declared key must never be empty.
+        Dim cajon As New HAL_CajonAutomaticoPosForNet(2, Nothing, Nothing, New CashChanger({New CashCount(CashCountType.Coin, 100, 5)}))
+        Dim entrado, cambio As Decimal, cancelado As Boolean
+        Assert.Equal("T4021", cajon.CobroAutomatico(0D, entrado, cambio, cancelado))
+        Assert.Equal(0D, entrado)
+    End Sub
+
+    <Fact>
     Public Sub ElVisorDelClienteMuestraElArticuloYElSubtotal()
         Dim visor As New LineDisplay(2, 20)
         PosExplorer.Register("PRUEBA VISOR", Function() visor)

@@ -18,7 +18,9 @@ Public Class TraducsTests
         Assert.True(Traducs.Traducs.Idioma_GrabarEnDisco(Traducs.Traducs.enumIdiomasTraducibles.Español))
         Traducs.Traducs.Inicializar()
         Assert.Equal("3ª", Traducs.Traducs.DameOrdinal(3, False))
-        ' A key without a text gives "" rather than Nothing.
+        ' A declared key gives its text (here its own name, the texts being in no file); an unknown
+        ' one gives "" rather than Nothing.
+        Assert.Equal("T4021", Traducs.Traducs.Traduc(4021))
         Assert.Equal("", Traducs.Traducs.Traduc(999999))
     End Sub
 
@@ -28,7 +30,7 @@ Public Class TraducsTests
         Traducs.Traducs_SQL.SQL_AddCol("Articulos", "Codigo", "código artículo")
         Traducs.Traducs_SQL.SQL_AddCol("Codigo", "CÓDIGO")
         Traducs.Traducs_SQL.SQL_AddCol("Codigo", "otro")
-        Assert.Equal("Codigo AS [Código artículo],Nombre,x AS y",
+        Assert.Equal("Codigo AS [Código artículo],Nombre AS [T7],x AS y",
                      Traducs.Traducs_SQL.SQL_TraducCols("Articulos", " Codigo,, Nombre ,x AS y"))
         Assert.Equal("Codigo AS [Código]", Traducs.Traducs_SQL.SQL_TraducCols("Clientes", "Codigo"))
         Assert.Equal("", Traducs.Traducs_SQL.SQL_TraducCols(Nothing, "Codigo"))
