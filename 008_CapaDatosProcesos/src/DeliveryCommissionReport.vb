@@ -109,7 +109,7 @@ Partial Public Class SalesReports3
                             ReDim Preserve descripciones(i)
                         End If
                         plus(i) = pluActual
-                        If Not l.aypz() Then
+                        If Not l.IsDescripcionPLUNull() Then
                             descripciones(i) = l.DescripcionPLU
                         Else
                             descripciones(i) = "**" & Traduc(13192) & "**"

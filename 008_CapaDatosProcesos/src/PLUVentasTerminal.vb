@@ -108,7 +108,7 @@ Public Class DocumentSummaryReport
 
                 For x As Integer = 0 To 99
                     If BaseResumen(x) <> 0 Then
-                        CsResumenIva.AxGC(x, CapaUtil.zSQL.FechaMinima, IvaResumen(x), BaseResumen(x), ImporteResumen(x), 0, 0, 0, Bdp2.LibConstantes.Red, " ", " ", Terminal)
+                        CsResumenIva.AddIvaRow(x, CapaUtil.zSQL.FechaMinima, IvaResumen(x), BaseResumen(x), ImporteResumen(x), 0, 0, 0, Bdp2.LibConstantes.Red, " ", " ", Terminal)
                     End If
                 Next
 
@@ -145,7 +145,7 @@ Public Class DocumentSummaryReport
                 For x As Integer = 1 To 99
 
                     If CodigoFP(x) > 0 Then
-                        CsResumenFp.AxFs(x, CapaUtil.zSQL.FechaMinima, CodigoFP(x), BaseFP(x), 0, NumeroFP(x), 0, 0, DescripcionFP(x), " ", " ", Terminal)
+                        CsResumenFp.AddFpRow(x, CapaUtil.zSQL.FechaMinima, CodigoFP(x), BaseFP(x), 0, NumeroFP(x), 0, 0, DescripcionFP(x), " ", " ", Terminal)
                     End If
 
                 Next
@@ -296,7 +296,7 @@ Public Class DocumentSummaryReport
         'Grabamos los ivas del ultimo Terminal
         For x As Integer = 0 To 99
             If BaseResumen(x) <> 0 Then
-                CsResumenIva.AxGC(x, CapaUtil.zSQL.FechaMinima, IvaResumen(x), BaseResumen(x), ImporteResumen(x), 0, 0, 0, Bdp2.LibConstantes.Red, " ", " ", Terminal)
+                CsResumenIva.AddIvaRow(x, CapaUtil.zSQL.FechaMinima, IvaResumen(x), BaseResumen(x), ImporteResumen(x), 0, 0, 0, Bdp2.LibConstantes.Red, " ", " ", Terminal)
             End If
         Next
 
@@ -325,7 +325,7 @@ Public Class DocumentSummaryReport
 
         For x As Integer = 1 To 99
             If CodigoFP(x) > 0 Then
-                CsResumenFp.AxFs(x, CapaUtil.zSQL.FechaMinima, CodigoFP(x), BaseFP(x), 0, NumeroFP(x), 0, 0, DescripcionFP(x), " ", " ", Terminal)
+                CsResumenFp.AddFpRow(x, CapaUtil.zSQL.FechaMinima, CodigoFP(x), BaseFP(x), 0, NumeroFP(x), 0, 0, DescripcionFP(x), " ", " ", Terminal)
             End If
         Next
 

@@ -271,7 +271,7 @@ Partial Public Class ReportBuilder
         ' Starts at 1 and requires a positive code, so code 0 never produces a row.
         For n = 1 To 99
             If formasPago(n) > 0 Then
-                tablaFp.axfs(n, CapaUtil.zSQL.FechaMinima, formasPago(n), importes(n), 0, 0, 0, 0, descripciones(n), " ", " ", ajuste)
+                tablaFp.AddFpRow(n, CapaUtil.zSQL.FechaMinima, formasPago(n), importes(n), 0, 0, 0, 0, descripciones(n), " ", " ", ajuste)
             End If
         Next
 

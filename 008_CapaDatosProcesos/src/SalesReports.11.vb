@@ -127,7 +127,7 @@ Partial Class SalesReports
                     End If
                 Next
                 'Numerico1, Numerico2, Numerico3 -> Udes,Total,Codigo
-                GeneralTA.Fila(CDec(i), CapaUtil.zSQL.FechaMinima, UdsLineasTempo, TotalRealLineaTempo, LineasDetallePorPlu(i), Nothing, DepartamentoTempo, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, DescripcionDetallePorPlu(i), DescripcionDepartamentoTempo, "", "", "", "", "", "", "", "")
+                GeneralTA.AddGeneralRow(CDec(i), CapaUtil.zSQL.FechaMinima, UdsLineasTempo, TotalRealLineaTempo, LineasDetallePorPlu(i), Nothing, DepartamentoTempo, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, DescripcionDetallePorPlu(i), DescripcionDepartamentoTempo, "", "", "", "", "", "", "", "")
                 ' Reset only after the row is written, so the next PLU starts from zero. Moving
                 ' this above Fila would write zero totals.
                 UdsLineasTempo = 0

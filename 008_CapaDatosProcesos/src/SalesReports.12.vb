@@ -196,7 +196,7 @@ Public Class SalesReports
                             IndPero += 1
                             desterm = TerminalMaintenanceValidator.akeb(TerRec)
                             ' The 1 in the eighth argument marks rows from the Tipo 6 pass.
-                            L_General.axgx(IndPero, ListaFecha(a), BaseImp(d), porcen(d), cuantia(d), TerRec, numver, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, PriSerie, desterm, ListaSerie(b), "", "", "", "", "", "", "")
+                            L_General.AddGeneralRow(IndPero, ListaFecha(a), BaseImp(d), porcen(d), cuantia(d), TerRec, numver, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, PriSerie, desterm, ListaSerie(b), "", "", "", "", "", "", "")
                         End If
                     Next
                     PriSerie = ""
@@ -355,7 +355,7 @@ Public Class SalesReports
                             IndPero += 1
                             desterm = TerminalMaintenanceValidator.akeb(TerRec)
                             ' The 2 in the eighth argument marks rows from the Tipo 1 pass.
-                            L_General.axgx(IndPero, ListaFecha(a), BaseImp(d), porcen(d), cuantia(d), TerRec, numver, 2, 0, 0, 0, 0, 0, 0, 0, 0, 0, PriSerie, desterm, ListaSerie(b), "", "", "", "", "", "", "")
+                            L_General.AddGeneralRow(IndPero, ListaFecha(a), BaseImp(d), porcen(d), cuantia(d), TerRec, numver, 2, 0, 0, 0, 0, 0, 0, 0, 0, 0, PriSerie, desterm, ListaSerie(b), "", "", "", "", "", "", "")
                         End If
                     Next
                     PriSerie = ""
@@ -520,7 +520,7 @@ Public Class SalesReports
                             DiasNumDias(7) += 1
                     End Select
                     ' Meter una fila al detalle del listado
-                    L_dias.aqcb(NumFilas, Cab.Fecha, Cab.Hora_Apertura, Cab.Hora_Cierre, Cab.Comensales, Cab.Numero_Documento, Cab.Mesa, sstotmin, TotMinutos, DiaSemana, 1)
+                    L_dias.AddDtEspecial21Row(NumFilas, Cab.Fecha, Cab.Hora_Apertura, Cab.Hora_Cierre, Cab.Comensales, Cab.Numero_Documento, Cab.Mesa, sstotmin, TotMinutos, DiaSemana, 1)
                     Tiempo = Nothing
                 End If
             Next
@@ -532,7 +532,7 @@ Public Class SalesReports
             For i As Integer = 1 To 7
                 ' The weekday name goes in the sixth argument, where detail rows carry the
                 ' document number, and diners go in the fifth.
-                L_TotDias.aqcb(i, zSQL.FechaMinima, zSQL.FechaMinima, zSQL.FechaMinima, DiasPersonas(i), NomDia(i), 0, "", DiasTotMinutos(i), "", DiasNumDias(i))
+                L_TotDias.AddDtEspecial21Row(i, zSQL.FechaMinima, zSQL.FechaMinima, zSQL.FechaMinima, DiasPersonas(i), NomDia(i), 0, "", DiasTotMinutos(i), "", DiasNumDias(i))
             Next
 
 

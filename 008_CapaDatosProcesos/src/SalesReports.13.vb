@@ -115,7 +115,7 @@ Partial Public Class SalesReports
                         ' The row counter is shared by the ticket and invoice passes, so every row
                         ' in Temp gets its own number.
                         Linea = Linea + 1
-                        Temp.axgm(Linea, zSQL.FechaMinima, Base(aux1), Importe_IVA(aux1), IVA(aux1), Departamentos(aux2), 0, 0, NomDepartamentos(aux2), "", "", 0)
+                        Temp.AddDeparPlusRow(Linea, zSQL.FechaMinima, Base(aux1), Importe_IVA(aux1), IVA(aux1), Departamentos(aux2), 0, 0, NomDepartamentos(aux2), "", "", 0)
                     End If
                 Next
 
@@ -227,7 +227,7 @@ Partial Public Class SalesReports
                         ' Invoice rows are added after the ticket rows and are not merged with
                         ' them, so one department and rate can appear twice: once from tickets and
                         ' once from invoices.
-                        Temp.axgm(Linea, zSQL.FechaMinima, Base(aux1), Importe_IVA(aux1), IVA(aux1), Departamentos(aux2), 0, 0, NomDepartamentos(aux2), "", "", 0)
+                        Temp.AddDeparPlusRow(Linea, zSQL.FechaMinima, Base(aux1), Importe_IVA(aux1), IVA(aux1), Departamentos(aux2), 0, 0, NomDepartamentos(aux2), "", "", 0)
                     End If
                 Next
                 'Borrar ARRAY UNIFICADO
@@ -443,7 +443,7 @@ Partial Public Class SalesReports
                     ' A day is written only when it had tickets. A day with tickets that total
                     ' zero is still listed.
                     If TicSumaSemana(1) <> 0 Then
-                        TablaResumenSalon.aqiu(Terminales(aux1),
+                        TablaResumenSalon.AddDtEspecial40Row(Terminales(aux1),
                                                zSQL.FechaMinima,
                                                ComSumaSemana(1),
                                                DesSumaSemana3(1),
@@ -453,7 +453,7 @@ Partial Public Class SalesReports
                                                cTextRwSalon)
                     End If
                     If TicSumaSemana(2) <> 0 Then
-                        TablaResumenSalon.aqiu(Terminales(aux1),
+                        TablaResumenSalon.AddDtEspecial40Row(Terminales(aux1),
                                                zSQL.FechaMinima,
                                                ComSumaSemana(2),
                                                DesSumaSemana3(2),
@@ -464,7 +464,7 @@ Partial Public Class SalesReports
                     End If
 
                     If TicSumaSemana(3) <> 0 Then
-                        TablaResumenSalon.aqiu(Terminales(aux1),
+                        TablaResumenSalon.AddDtEspecial40Row(Terminales(aux1),
                                                zSQL.FechaMinima,
                                                ComSumaSemana(3),
                                                DesSumaSemana3(3),
@@ -475,7 +475,7 @@ Partial Public Class SalesReports
                     End If
 
                     If TicSumaSemana(4) <> 0 Then
-                        TablaResumenSalon.aqiu(Terminales(aux1),
+                        TablaResumenSalon.AddDtEspecial40Row(Terminales(aux1),
                                                zSQL.FechaMinima,
                                                ComSumaSemana(4),
                                                DesSumaSemana3(4),
@@ -486,7 +486,7 @@ Partial Public Class SalesReports
                     End If
 
                     If TicSumaSemana(5) <> 0 Then
-                        TablaResumenSalon.aqiu(Terminales(aux1),
+                        TablaResumenSalon.AddDtEspecial40Row(Terminales(aux1),
                                                zSQL.FechaMinima,
                                                ComSumaSemana(5),
                                                DesSumaSemana3(5),
@@ -497,7 +497,7 @@ Partial Public Class SalesReports
                     End If
 
                     If TicSumaSemana(6) <> 0 Then
-                        TablaResumenSalon.aqiu(Terminales(aux1),
+                        TablaResumenSalon.AddDtEspecial40Row(Terminales(aux1),
                                                zSQL.FechaMinima,
                                                ComSumaSemana(6),
                                                DesSumaSemana3(6),
@@ -509,7 +509,7 @@ Partial Public Class SalesReports
 
                     ' Sunday is written last so it follows Saturday.
                     If TicSumaSemana(0) <> 0 Then
-                        TablaResumenSalon.aqiu(Terminales(aux1),
+                        TablaResumenSalon.AddDtEspecial40Row(Terminales(aux1),
                                                zSQL.FechaMinima,
                                                ComSumaSemana(0),
                                                DesSumaSemana3(0),
@@ -535,33 +535,33 @@ Partial Public Class SalesReports
 
 
             If NumTicketsSemana(1) <> 0 Then
-                TablaResumen.aqiu(1, zSQL.FechaMinima, NumComensalesSemana(1), DesSumaSemana(1), NumTicketsSemana(1), TotalSemana(1), 0, "")
+                TablaResumen.AddDtEspecial40Row(1, zSQL.FechaMinima, NumComensalesSemana(1), DesSumaSemana(1), NumTicketsSemana(1), TotalSemana(1), 0, "")
             End If
 
             If NumTicketsSemana(2) <> 0 Then
-                TablaResumen.aqiu(2, zSQL.FechaMinima, NumComensalesSemana(2), DesSumaSemana(2), NumTicketsSemana(2), TotalSemana(2), 0, "")
+                TablaResumen.AddDtEspecial40Row(2, zSQL.FechaMinima, NumComensalesSemana(2), DesSumaSemana(2), NumTicketsSemana(2), TotalSemana(2), 0, "")
             End If
 
             If NumTicketsSemana(3) <> 0 Then
-                TablaResumen.aqiu(3, zSQL.FechaMinima, NumComensalesSemana(3), DesSumaSemana(3), NumTicketsSemana(3), TotalSemana(3), 0, "")
+                TablaResumen.AddDtEspecial40Row(3, zSQL.FechaMinima, NumComensalesSemana(3), DesSumaSemana(3), NumTicketsSemana(3), TotalSemana(3), 0, "")
             End If
 
             If NumTicketsSemana(4) <> 0 Then
-                TablaResumen.aqiu(4, zSQL.FechaMinima, NumComensalesSemana(4), DesSumaSemana(4), NumTicketsSemana(4), TotalSemana(4), 0, "")
+                TablaResumen.AddDtEspecial40Row(4, zSQL.FechaMinima, NumComensalesSemana(4), DesSumaSemana(4), NumTicketsSemana(4), TotalSemana(4), 0, "")
             End If
 
             If NumTicketsSemana(5) <> 0 Then
-                TablaResumen.aqiu(5, zSQL.FechaMinima, NumComensalesSemana(5), DesSumaSemana(5), NumTicketsSemana(5), TotalSemana(5), 0, "")
+                TablaResumen.AddDtEspecial40Row(5, zSQL.FechaMinima, NumComensalesSemana(5), DesSumaSemana(5), NumTicketsSemana(5), TotalSemana(5), 0, "")
             End If
 
             If NumTicketsSemana(6) <> 0 Then
-                TablaResumen.aqiu(6, zSQL.FechaMinima, NumComensalesSemana(6), DesSumaSemana(6), NumTicketsSemana(6), TotalSemana(6), 0, "")
+                TablaResumen.AddDtEspecial40Row(6, zSQL.FechaMinima, NumComensalesSemana(6), DesSumaSemana(6), NumTicketsSemana(6), TotalSemana(6), 0, "")
             End If
 
             If NumTicketsSemana(0) <> 0 Then
                 ' Sunday is written with 7 rather than its DayOfWeek value 0, so the keys run 1 to
                 ' 7 from Monday to Sunday.
-                TablaResumen.aqiu(7, zSQL.FechaMinima, NumComensalesSemana(0), DesSumaSemana(0), NumTicketsSemana(0), TotalSemana(0), 0, "")
+                TablaResumen.AddDtEspecial40Row(7, zSQL.FechaMinima, NumComensalesSemana(0), DesSumaSemana(0), NumTicketsSemana(0), TotalSemana(0), 0, "")
             End If
 
             TablaResumen.AcceptChanges()

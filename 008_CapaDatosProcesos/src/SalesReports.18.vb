@@ -88,7 +88,7 @@ Public Class SalesReports
             ReDim Preserve matrizCodDepartStr(0 To cuentaMatriz)
           End If
           matrizCodDepartDec(cuentaMatriz) = val
-          If Not DtDeparintRow.aypg() Then
+          If Not DtDeparintRow.IsNom_DeparNull() Then
             matrizCodDepartStr(cuentaMatriz) = DtDeparintRow.Nom_Depar
           Else
             matrizCodDepartStr(cuentaMatriz) = ""
@@ -128,7 +128,7 @@ Public Class SalesReports
               ReDim Preserve matrizCodDepartStr(0 To cuentaMatriz)
             End If
             matrizCodDepartDec(cuentaMatriz) = val
-            If Not DtDeparintRow.aypf() Then
+            If Not DtDeparintRow.IsNom_Depar_AuxNull() Then
               matrizCodDepartStr(cuentaMatriz) = DtDeparintRow.Nom_Depar_Aux
             Else
               matrizCodDepartStr(cuentaMatriz) = ""
@@ -194,7 +194,7 @@ Public Class SalesReports
         nr += 1
         ' Convert.ToInt32 rounds a fractional code to the nearest integer and throws
         ' OverflowException for a code outside the Int32 range.
-        DsInf.axgm(nr, zSQL.FechaMinima(), unidades, total, 0, Convert.ToInt32(matrizCodDepartDec(i)), 0, 0, matrizCodDepartStr(i), "", "", 0)
+        DsInf.AddDeparPlusRow(nr, zSQL.FechaMinima(), unidades, total, 0, Convert.ToInt32(matrizCodDepartDec(i)), 0, 0, matrizCodDepartStr(i), "", "", 0)
         acumulado_Resto += total
         ' Both accumulators are cleared so one department's figures never carry into the next.
         unidades = 0
@@ -435,7 +435,7 @@ Public Class SalesReports
         TotalBaseGeneral += BaseGeneral
 
         'Cargamos el motico
-        tmpDs.axgx(clave, FechaAMeter, _
+        tmpDs.AddGeneralRow(clave, FechaAMeter, _
                    BaseSuperRed, ImporteSuperRed, BaseRed, _
                      ImporteRed, BaseGeneral, ImporteGeneral, _
                       BaseExenta, ImporteExenta, 0, 0, _
@@ -603,7 +603,7 @@ Public Class SalesReports
 
 
         'Cargamos el motico
-        tmpDs.axgx(clave, FechaAMeter, _
+        tmpDs.AddGeneralRow(clave, FechaAMeter, _
                  BaseSuperRed, ImporteSuperRed, BaseRed, _
                    ImporteRed, BaseGeneral, ImporteGeneral, _
                     BaseExenta, ImporteExenta, 0, 0, _
@@ -626,19 +626,19 @@ Public Class SalesReports
       ' give two rows keyed 1 and 2.
       If TotalBaseExenta <> 0 Then
         clave = clave + 1
-        dsSumaVentaIVasDepart.axgc(clave, zSQL.FechaMinima(), _
+        dsSumaVentaIVasDepart.AddIvaRow(clave, zSQL.FechaMinima(), _
                  0, TotalBaseExenta, TotalExenta, 0, 0, 0, " ", " ", " ", 0)
       End If
 
       If TotalBaseSuperRed <> 0 Then
         clave = clave + 1
-        dsSumaVentaIVasDepart.axgc(clave, zSQL.FechaMinima(), _
+        dsSumaVentaIVasDepart.AddIvaRow(clave, zSQL.FechaMinima(), _
                  4, TotalBaseSuperRed, TotalSuperRed, 0, 0, 0, " ", " ", " ", 0)
       End If
 
       If TotalBaseRed <> 0 Then
         clave = clave + 1
-        dsSumaVentaIVasDepart.axgc(clave, zSQL.FechaMinima(), _
+        dsSumaVentaIVasDepart.AddIvaRow(clave, zSQL.FechaMinima(), _
                  10, TotalBaseRed, TotalRed, 0, 0, 0, " ", " ", " ", 0)
 
       End If
@@ -646,7 +646,7 @@ Public Class SalesReports
 
       If TotalBaseGeneral <> 0 Then
         clave = clave + 1
-        dsSumaVentaIVasDepart.axgc(clave, zSQL.FechaMinima(), _
+        dsSumaVentaIVasDepart.AddIvaRow(clave, zSQL.FechaMinima(), _
                   21, TotalBaseGeneral, TotalGeneral, 0, 0, 0, " ", " ", " ", 0)
       End If
 

@@ -209,7 +209,7 @@ Partial Public Class SalesReports
                 unidades = CDec(fila("Uds"))
                 ' dtStock is still empty here, so each purchase row becomes a new report row
                 ' without any lookup.
-                dtStock.aqsu(codigo, descripcion, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, False)
+                dtStock.AddDtStockRow(codigo, descripcion, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, False)
             Next
             dtStock.AcceptChanges()
 
@@ -229,7 +229,7 @@ Partial Public Class SalesReports
                     ' The final aqsu flag is True only for rows first created from
                     ' Documentos_Lineas figures (staff, invitations, sales, waste). Purchases,
                     ' transfers, adjustments and inventory rows pass False.
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, True)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, True)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -246,7 +246,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, True)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, True)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -261,7 +261,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, True)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, True)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -276,7 +276,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, True)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, 0D, True)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -291,7 +291,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, True)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, True)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -306,7 +306,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, True)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, 0D, True)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -321,7 +321,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, True)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, 0D, True)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -336,7 +336,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, True)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, 0D, True)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -351,7 +351,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, False)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, unidades, 0D, 0D, 0D, False)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -366,7 +366,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, unidades, 0D, 0D, False)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, unidades, 0D, 0D, False)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -381,7 +381,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = CStr(fila("Descripcion"))
-                    dtStock.aqsu(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, unidades, 0D, False)
+                    dtStock.AddDtStockRow(codigo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, unidades, 0D, False)
                 End If
             Next
 
@@ -396,7 +396,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = ArticuloMantenimiento.yfu(filaInventario.CodArticulo)
-                    dtStock.aqsu(filaInventario.CodArticulo, descripcion, filaInventario.SA, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, False)
+                    dtStock.AddDtStockRow(filaInventario.CodArticulo, descripcion, filaInventario.SA, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, False)
                 End If
             Next
             dtStock.AcceptChanges()
@@ -411,7 +411,7 @@ Partial Public Class SalesReports
                 Next
                 If Not encontrado Then
                     descripcion = ArticuloMantenimiento.yfu(filaInventario.CodArticulo)
-                    dtStock.aqsu(filaInventario.CodArticulo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, filaInventario.SA, False)
+                    dtStock.AddDtStockRow(filaInventario.CodArticulo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, filaInventario.SA, False)
                 End If
             Next
             dtStock.AcceptChanges()

@@ -223,7 +223,7 @@ Public Class SalesReports
                         TEFPQ(0).Numerico2 = TEFPQ(0).Numerico2 + TUImp_Ant
                         TEFPQ(0).Numerico3 = TEFPQ(0).Numerico3 + TUNd
                     Else
-                        TEFP.axfs(TDep(PLUr2), zSQL.FechaMinima(), TUPLUt, TUImp_Ant, TUNd, TTiempo2, 0, TCBID, TDep_Desc(PLUr2), TTiempoDesc, TUANT, 0)
+                        TEFP.AddFpRow(TDep(PLUr2), zSQL.FechaMinima(), TUPLUt, TUImp_Ant, TUNd, TTiempo2, 0, TCBID, TDep_Desc(PLUr2), TTiempoDesc, TUANT, 0)
                     End If
                     ' The accumulators live outside the department loop, so they must be zeroed
                     ' here. Otherwise one department's totals would carry into the next.
@@ -363,7 +363,7 @@ Public Class SalesReports
                         TEFPQ(0).Numerico1 = TEFPQ(0).Numerico1 + TUPLUt
                         TEFPQ(0).Numerico2 = TEFPQ(0).Numerico2 + TUNd
                     Else
-                        TEFP.axfs(TPLU(PLUr2), zSQL.FechaMinima(), TUPLUt, TUNd, TTiempo2, 0, 0, TCBID, TArt(PLUr2), TTiempoDesc, TUANT, 0)
+                        TEFP.AddFpRow(TPLU(PLUr2), zSQL.FechaMinima(), TUPLUt, TUNd, TTiempo2, 0, 0, TCBID, TArt(PLUr2), TTiempoDesc, TUANT, 0)
                     End If
                     TUPLUt = 0
                     TUNd = 0
@@ -460,7 +460,7 @@ Public Class SalesReports
                         TEFPQ(0).Numerico1 = TEFPQ(0).Numerico1 + TUPLUt
                         TEFPQ(0).Numerico2 = TEFPQ(0).Numerico2 + TUNd
                     Else
-                        TEFP.axfs(TPLU(PLUr2), zSQL.FechaMinima(), TUPLUt, TUNd, TTiempo2, 0, 0, TCBID, TArt(PLUr2), TTiempoDesc, TUANT, 0)
+                        TEFP.AddFpRow(TPLU(PLUr2), zSQL.FechaMinima(), TUPLUt, TUNd, TTiempo2, 0, 0, TCBID, TArt(PLUr2), TTiempoDesc, TUANT, 0)
                     End If
                     TUNd = 0
                     TUPLUt = 0

@@ -184,29 +184,29 @@ Partial Public Class SalesReports
                     ' The shift's deposit, incoming sum, outgoing sum and cash total go in
                     ' matching positions. The shift number is passed both as an integer and as the
                     ' "TURNO n" label, so the two must agree.
-                    Tabla.axgx(Indice, RegCaj.Fecha, RegCaj.Deposito_T1, EfectivoEntradaT(1), EfectivoSalidaT(1), RegCaj.Total_Efectivo_T1, RegCaj.Terminal, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 1", "", "", "", "", "", "", "", "")
+                    Tabla.AddGeneralRow(Indice, RegCaj.Fecha, RegCaj.Deposito_T1, EfectivoEntradaT(1), EfectivoSalidaT(1), RegCaj.Total_Efectivo_T1, RegCaj.Terminal, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 1", "", "", "", "", "", "", "", "")
                     ' Indice only advances when a row is added, so row numbers run without gaps
                     ' across all terminals and dates.
                     Indice += 1
                 End If
 
                 If RegCaj.Estado_T2 > 0 Then
-                    Tabla.axgx(Indice, RegCaj.Fecha, RegCaj.Deposito_T2, EfectivoEntradaT(2), EfectivoSalidaT(2), RegCaj.Total_Efectivo_T2, RegCaj.Terminal, 2, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 2", "", "", "", "", "", "", "", "")
+                    Tabla.AddGeneralRow(Indice, RegCaj.Fecha, RegCaj.Deposito_T2, EfectivoEntradaT(2), EfectivoSalidaT(2), RegCaj.Total_Efectivo_T2, RegCaj.Terminal, 2, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 2", "", "", "", "", "", "", "", "")
                     Indice += 1
                 End If
 
                 If RegCaj.Estado_T3 > 0 Then
-                    Tabla.axgx(Indice, RegCaj.Fecha, RegCaj.Deposito_T3, EfectivoEntradaT(3), EfectivoSalidaT(3), RegCaj.Total_Efectivo_T3, RegCaj.Terminal, 3, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 3", "", "", "", "", "", "", "", "")
+                    Tabla.AddGeneralRow(Indice, RegCaj.Fecha, RegCaj.Deposito_T3, EfectivoEntradaT(3), EfectivoSalidaT(3), RegCaj.Total_Efectivo_T3, RegCaj.Terminal, 3, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 3", "", "", "", "", "", "", "", "")
                     Indice += 1
                 End If
 
                 If RegCaj.Estado_T4 > 0 Then
-                    Tabla.axgx(Indice, RegCaj.Fecha, RegCaj.Deposito_T4, EfectivoEntradaT(4), EfectivoSalidaT(4), RegCaj.Total_Efectivo_T4, RegCaj.Terminal, 4, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 4", "", "", "", "", "", "", "", "")
+                    Tabla.AddGeneralRow(Indice, RegCaj.Fecha, RegCaj.Deposito_T4, EfectivoEntradaT(4), EfectivoSalidaT(4), RegCaj.Total_Efectivo_T4, RegCaj.Terminal, 4, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 4", "", "", "", "", "", "", "", "")
                     Indice += 1
                 End If
 
                 If RegCaj.Estado_T5 > 0 Then
-                    Tabla.axgx(Indice, RegCaj.Fecha, RegCaj.Deposito_T5, EfectivoEntradaT(5), EfectivoSalidaT(5), RegCaj.Total_Efectivo_T5, RegCaj.Terminal, 5, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 5", "", "", "", "", "", "", "", "")
+                    Tabla.AddGeneralRow(Indice, RegCaj.Fecha, RegCaj.Deposito_T5, EfectivoEntradaT(5), EfectivoSalidaT(5), RegCaj.Total_Efectivo_T5, RegCaj.Terminal, 5, 0, 0, 0, 0, 0, 0, 0, 0, 0, Terminal, "TURNO 5", "", "", "", "", "", "", "", "")
                     Indice += 1
                 End If
             Next

@@ -88,7 +88,7 @@ Partial Public Class SalesReports
 
                 If Not bas(i) = 0 Then
                     numivas += 1
-                    ivas.Add(numivas, zSQL.FechaMinima, por(i), bas(i), iva(i), 0, 0, 0, " ", " ", " ", 0)
+                    ivas.AddIvaRow(numivas, zSQL.FechaMinima, por(i), bas(i), iva(i), 0, 0, 0, " ", " ", " ", 0)
                 End If
 
             Next

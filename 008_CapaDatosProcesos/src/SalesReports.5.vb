@@ -87,7 +87,7 @@ Partial Public Class SalesReports
                         ' The merge step reads total, diners, tickets and terminal from Numerico1,
                         ' Numerico2, NumericoInt1 and NumericoInt5, so these argument positions
                         ' must stay aligned with those columns.
-                        DtLi.axgx(ContLineas, FechaAnt, TotalesPorFecha, ComensalesPorFecha, 0, 0, 0, 0, 0, 0, 0, 0, TicketsPorFecha, DiaSemana, 0, 0, CInt(TerminalAnt), TerminalNombre, "", "", "", "", "", "", "", "", "")
+                        DtLi.AddGeneralRow(ContLineas, FechaAnt, TotalesPorFecha, ComensalesPorFecha, 0, 0, 0, 0, 0, 0, 0, 0, TicketsPorFecha, DiaSemana, 0, 0, CInt(TerminalAnt), TerminalNombre, "", "", "", "", "", "", "", "", "")
                     End If
 
                     TotalesPorFecha = 0
@@ -131,7 +131,7 @@ Partial Public Class SalesReports
                     If FechaAnt.DayOfWeek = DayOfWeek.Saturday Then DiaSemana = 6
                     If FechaAnt.DayOfWeek = DayOfWeek.Sunday Then DiaSemana = 7
 
-                    DtLi.axgx(ContLineas, FechaAnt, TotalesPorFecha, ComensalesPorFecha, 0, 0, 0, 0, 0, 0, 0, 0, TicketsPorFecha, DiaSemana, 0, 0, CInt(TerminalAnt), TerminalNombre, "", "", "", "", "", "", "", "", "")
+                    DtLi.AddGeneralRow(ContLineas, FechaAnt, TotalesPorFecha, ComensalesPorFecha, 0, 0, 0, 0, 0, 0, 0, 0, TicketsPorFecha, DiaSemana, 0, 0, CInt(TerminalAnt), TerminalNombre, "", "", "", "", "", "", "", "", "")
                 End If
             End If
 
@@ -206,7 +206,7 @@ Partial Public Class SalesReports
                 If (TerminalAnt > 0 AndAlso TerminalAnt <> drC.Terminal) Or (DiaSemana > 0 AndAlso DiaSemana <> drC.Tipo) Then
                     'Aquí ya estoy en T2
                     ContLineas += 1
-                    DtLi.axgx(ContLineas, zSQL.FechaMinima(), TotalPorFechaT1, TotalTicketsPorFechaT1, TerminalAnt, 0, 0, 0, 0, 0, 0, 0, DiaSemana, 0, 0, 0, 0, NumInicial, NumFinal, MensajeFinTicket, "", "", "", "", "", "", "")
+                    DtLi.AddGeneralRow(ContLineas, zSQL.FechaMinima(), TotalPorFechaT1, TotalTicketsPorFechaT1, TerminalAnt, 0, 0, 0, 0, 0, 0, 0, DiaSemana, 0, 0, 0, 0, NumInicial, NumFinal, MensajeFinTicket, "", "", "", "", "", "", "")
                     TotalPorFechaT1 = 0
                     TotalTicketsPorFechaT1 = 0
                     ' The new group starts from the current row, whose amounts are added below.
@@ -217,7 +217,7 @@ Partial Public Class SalesReports
                     For i = 0 To 99
                         If TotalesIvasT1(i) <> 0 Then
                             ContLineasIVAS = ContLineasIVAS + 1
-                            DtIvas.axgc(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
+                            DtIvas.AddIvaRow(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
                         End If
                     Next
                     For i = 0 To 99
@@ -342,7 +342,7 @@ Partial Public Class SalesReports
             If TerminalAnt > 0 AndAlso DiaSemana > 0 Then
                 'Aquí ya estoy en T2
                 ContLineas += 1
-                DtLi.axgx(ContLineas, zSQL.FechaMinima(), TotalPorFechaT1, TotalTicketsPorFechaT1, TerminalAnt, 0, 0, 0, 0, 0, 0, 0, DiaSemana, 0, 0, 0, 0, NumInicial, NumFinal, MensajeFinTicket, "", "", "", "", "", "", "")
+                DtLi.AddGeneralRow(ContLineas, zSQL.FechaMinima(), TotalPorFechaT1, TotalTicketsPorFechaT1, TerminalAnt, 0, 0, 0, 0, 0, 0, 0, DiaSemana, 0, 0, 0, 0, NumInicial, NumFinal, MensajeFinTicket, "", "", "", "", "", "", "")
                 TotalPorFechaT1 = 0
                 TotalTicketsPorFechaT1 = 0
                 NumInicial = ""
@@ -350,7 +350,7 @@ Partial Public Class SalesReports
                 For i = 0 To 99
                     If TotalesIvasT1(i) <> 0 Then
                         ContLineasIVAS = ContLineasIVAS + 1
-                        DtIvas.axgc(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
+                        DtIvas.AddIvaRow(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
                     End If
                 Next
                 For i = 0 To 99
@@ -390,14 +390,14 @@ Partial Public Class SalesReports
                 For i = 1 To 99
                     If CodigosFormasPagoCaja(i) > 0 Then
                         NumeroLineas += 1
-                        dtArq.axgc(NumeroLineas, dr.Fecha, TotalesFormasPagoCaja(i), 0, 0, 0, 0, CType(CodigosFormasPagoCaja(i), Integer), FormasPagoCaja(i), "", "", dr.Terminal)
+                        dtArq.AddIvaRow(NumeroLineas, dr.Fecha, TotalesFormasPagoCaja(i), 0, 0, 0, 0, CType(CodigosFormasPagoCaja(i), Integer), FormasPagoCaja(i), "", "", dr.Terminal)
                     End If
                 Next
                 NumeroLineas += 1
                 ' The five deposit fields are added together. This total also raises the cash line
                 ' of the closing summary below.
                 total = dr.Deposito_T1 + dr.Deposito_T2 + dr.Deposito_T3 + dr.Deposito_T4 + dr.Deposito_T5
-                dtArq.axgc(NumeroLineas, dr.Fecha, 0, total, 0, 0, 0, 0, "", "DEPOSITO", "", dr.Terminal)
+                dtArq.AddIvaRow(NumeroLineas, dr.Fecha, 0, total, 0, 0, 0, 0, "", "DEPOSITO", "", dr.Terminal)
 
                 Dim TotalSalidasF As Decimal = 0
                 ' The outflow line is added only when Leer finds a closing for this terminal and
@@ -410,7 +410,7 @@ Partial Public Class SalesReports
                     TotalSalidasF = TotalesSintetico(1) + TotalesSintetico(2) + TotalesSintetico(3) + TotalesSintetico(4) + TotalesSintetico(5)
 
                     NumeroLineas += 1
-                    dtArq.axgc(NumeroLineas, dr.Fecha, 0, 0, TotalSalidasF, 0, 0, 0, "", "", "TOTAL SALIDAS", dr.Terminal)
+                    dtArq.AddIvaRow(NumeroLineas, dr.Fecha, 0, 0, TotalSalidasF, 0, 0, 0, "", "", "TOTAL SALIDAS", dr.Terminal)
                 End If
 
                 Dim FormasPago As Decimal() = Nothing
@@ -436,7 +436,7 @@ Partial Public Class SalesReports
                         End If
 
                         IncrementarContado += Importes(C)
-                        dtF.axfs(C, zSQL.FechaMinima(), FormasPago(C), Importes(C), 0, 0, 0, 0, Ticket(C), "", "", 0)
+                        dtF.AddFpRow(C, zSQL.FechaMinima(), FormasPago(C), Importes(C), 0, 0, 0, 0, Ticket(C), "", "", 0)
                     End If
                 Next
                 ' With no code 1 among the closing methods, a cash line is still written carrying
@@ -448,7 +448,7 @@ Partial Public Class SalesReports
                     Importes(1) = total
                     'SI es de contado  lo incrementaremos con la diferencia de caja
                     IncrementarContado += Importes(1)
-                    dtF.axfs(C, zSQL.FechaMinima(), 1, Importes(1), 0, 0, 0, 0, Ticket(1), "", "", 0)
+                    dtF.AddFpRow(C, zSQL.FechaMinima(), 1, Importes(1), 0, 0, 0, 0, Ticket(1), "", "", 0)
                 End If
             Next
 
@@ -463,7 +463,7 @@ Partial Public Class SalesReports
                     If CodigosFormasPagoCaja(C) = dr3.Numerico1 Then
                         ImporteDiferencia = TotalesFormasPagoCaja(C) - dr3.Numerico2
                         cont = cont + 1
-                        dtDescuadres.axfs(cont, zSQL.FechaMinima(), CodigosFormasPagoCaja(C), ImporteDiferencia, 0, 0, 0, 0, FormasPagoCaja(C), "", "", 0)
+                        dtDescuadres.AddFpRow(cont, zSQL.FechaMinima(), CodigosFormasPagoCaja(C), ImporteDiferencia, 0, 0, 0, 0, FormasPagoCaja(C), "", "", 0)
                         CodigosFormasPagoCaja(C) = 0
                     End If
                 Next
@@ -475,7 +475,7 @@ Partial Public Class SalesReports
                 If CodigosFormasPagoCaja(C) > 0 Then
                     ImporteDiferencia = TotalesFormasPagoCaja(C)
                     cont = cont + 1
-                    dtDescuadres.axfs(cont, zSQL.FechaMinima(), CodigosFormasPagoCaja(C), ImporteDiferencia, 0, 0, 0, 0, FormasPagoCaja(C), "", "", 0)
+                    dtDescuadres.AddFpRow(cont, zSQL.FechaMinima(), CodigosFormasPagoCaja(C), ImporteDiferencia, 0, 0, 0, 0, FormasPagoCaja(C), "", "", 0)
                 End If
             Next
 

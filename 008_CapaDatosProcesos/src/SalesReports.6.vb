@@ -399,13 +399,13 @@ Partial Public Class SalesReports
                     If Fila1.PLU >= ParametroDec("ArtiIni") And Fila1.PLU <= ParametroDec("ArtiFin") Then
 
                         NumeroLineas = NumeroLineas + 1
-                        If Not Fila1.aqyr Then
+                        If Not Fila1.IsNomDeparNull Then
                             NomDepar = Fila1.NomDepar
                         Else
                             NomDepar = ""
                         End If
 
-                        If Not Fila1.aqyq Then
+                        If Not Fila1.IsDescripcionNull Then
                             Descripcion = Fila1.Descripcion
                         Else
                             Descripcion = ""
@@ -416,7 +416,7 @@ Partial Public Class SalesReports
                         ' 5,0,0,0,0 and 0,0,2,0,0. Linea is zeroed after every write so units
                         ' never carry into the next row.
                         Linea(lcindex) = Fila1.Uni
-                        tabla.AxGx(NumeroLineas, zSQL.FechaMinima,
+                        tabla.AddGeneralRow(NumeroLineas, zSQL.FechaMinima,
                                     Linea(0), Linea(1), Linea(2), Linea(3), Linea(4), Fila1.Departamento, Fila1.PLU,
                                     0, 0, 0, 0, 0, 0, 0, 0,
                                     NomDepar, Descripcion, "", "", "", "", "", "", "", "")
@@ -443,20 +443,20 @@ Partial Public Class SalesReports
 
                         ' NumeroLineas continues from the first pass so row numbers stay unique.
                         NumeroLineas = NumeroLineas + 1
-                        If Not Fila1.aqys Then
+                        If Not Fila1.IsNomDeparAuxNull Then
                             NomDepar = Fila1.NomDeparAux
                         Else
                             NomDepar = ""
                         End If
 
-                        If Not Fila1.aqys Then
+                        If Not Fila1.IsNomDeparAuxNull Then
                             Descripcion = Fila1.Descripcion_Auxiliar
                         Else
                             Descripcion = ""
                         End If
 
                         Linea(lcindex) = Fila1.Uni
-                        tabla.AxGx(NumeroLineas, zSQL.FechaMinima,
+                        tabla.AddGeneralRow(NumeroLineas, zSQL.FechaMinima,
                                     Linea(0), Linea(1), Linea(2), Linea(3), Linea(4),
                                     Fila1.Departamento_Aux_Combinado, Fila1.PLU_Aux_Combinado, 0, 0, 0, 0, 0, 0, 0, 0, NomDepar, Descripcion,
                                     "", "", "", "", "", "", "", "")

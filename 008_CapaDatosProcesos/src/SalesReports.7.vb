@@ -64,7 +64,7 @@ Partial Class SalesReports
             ' the report.
             ndxLinTerum += 1
             ' The last argument is 1 here and rises to 7 for invitations, one value per section.
-            Dita.aqje(ndxTerminal, ndxLinTerum, "TOTAL DE CAJA (Entradas)", 0, drTerminal("Total"), 0, ndxTipoMov, 1)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, "TOTAL DE CAJA (Entradas)", 0, drTerminal("Total"), 0, ndxTipoMov, 1)
          Next
 
          '-- ENTRADAS UNIDADES
@@ -88,7 +88,7 @@ Partial Class SalesReports
             ' this one's last family.
             ndxCodFamil = drUnidMovEntrada("CodFamilia")
 
-            Dita.aqje(ndxTerminal, ndxLinTerum, lsFamilia, drUnidMovEntrada("Uni"), drUnidMovEntrada("Total"), drUnidMovEntrada("CodFamilia"), ndxTipoMov, 2)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, lsFamilia, drUnidMovEntrada("Uni"), drUnidMovEntrada("Total"), drUnidMovEntrada("CodFamilia"), ndxTipoMov, 2)
 
          Next
          sqlCampos = "Documentos_Lineas.Descripcion_Base, SUM(Documentos_Lineas.Unidades) AS Uni, SUM(Documentos_Lineas.Total_Base_Comb_Real_Linea) AS Total, Articulos.CodFamilia, Documentos_Lineas.PLU, Documentos_Lineas.Terminal"
@@ -119,7 +119,7 @@ Partial Class SalesReports
             End If
             ndxLinTerum += 1
             ndxCodFamil = drUnidMovEntrada("CodFamilia")
-            Dita.aqje(ndxTerminal, ndxLinTerum, lsFamilia, drUnidMovEntrada("Uni"), drUnidMovEntrada("Total"), drUnidMovEntrada("CodFamilia"), s1, 2)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, lsFamilia, drUnidMovEntrada("Uni"), drUnidMovEntrada("Total"), drUnidMovEntrada("CodFamilia"), s1, 2)
          Next
          sqlCampos = "Documentos_Lineas.Descripcion_Auxiliar, SUM(Documentos_Lineas.Unidades) AS Uni, SUM(Documentos_Lineas.Total_Aux_Comb_Real_Linea) AS Total, Articulos.CodFamilia, Documentos_Lineas.PLU_Aux_Combinado, Documentos_Lineas.Terminal"
          ' The join is on the auxiliary PLU, so this row takes the auxiliary article's family.
@@ -142,7 +142,7 @@ Partial Class SalesReports
             End If
             ndxLinTerum = ndxLinTerum + 1
             ndxCodFamil = drUnidMovEntrada("CodFamilia")
-            Dita.aqje(ndxTerminal, ndxLinTerum, lsFamilia, drUnidMovEntrada("Uni"), drUnidMovEntrada("Total"), drUnidMovEntrada("CodFamilia"), s1, 2)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, lsFamilia, drUnidMovEntrada("Uni"), drUnidMovEntrada("Total"), drUnidMovEntrada("CodFamilia"), s1, 2)
 
          Next
          '--- MOVIMIENTO DE CAJA POR TIPOS  (Entradas y Salidas)
@@ -157,7 +157,7 @@ Partial Class SalesReports
             ndxLinTerum += 1
             ' Each terminal and concept pair gets its own group number.
             ndxTipoMov += 1
-            Dita.aqje(ndxTerminal, ndxLinTerum, drMovPorTipo("Concepto"), drMovPorTipo("Numero"), drMovPorTipo("Total"), 0, ndxTipoMov, 3)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, drMovPorTipo("Concepto"), drMovPorTipo("Numero"), drMovPorTipo("Total"), 0, ndxTipoMov, 3)
          Next
          '------MOVIMIENTO DE UNIDAD
          sqlCampos = "Terminal, PLU, SUM(Unidades) AS Uni, SUM(Total_Real_Linea) AS Total"
@@ -179,7 +179,7 @@ Partial Class SalesReports
             If CDec(drMovPlus("PLU")) <> ndxCodFamil Then ndxTipoMov += 1
             ndxLinTerum += 1
             ndxCodFamil = drMovPlus("PLU")
-            Dita.aqje(ndxTerminal, ndxLinTerum, lsNomArti, drMovPlus("Uni"), drMovPlus("Total"), 0, ndxTipoMov, 4)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, lsNomArti, drMovPlus("Uni"), drMovPlus("Total"), 0, ndxTipoMov, 4)
          Next
          '-----ANULACIONES CON TICKET
          sqlCampos = "Terminal, SUM(Unidades) AS Uni, SUM(Total_Linea) AS Total"
@@ -192,7 +192,7 @@ Partial Class SalesReports
          For Each drAnulasTito In dtAnulasTito.Select
             ndxTerminal = TerminalMaintenanceValidator.akdy(drAnulasTito("Terminal"))
             ndxLinTerum += 1
-            Dita.aqje(ndxTerminal, ndxLinTerum, "ANULACIONES CON EMISIÓN DE COMPROBANTE", drAnulasTito("Uni"), drAnulasTito("Total"), 0, ndxTipoMov, 5)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, "ANULACIONES CON EMISIÓN DE COMPROBANTE", drAnulasTito("Uni"), drAnulasTito("Total"), 0, ndxTipoMov, 5)
          Next
          '-----ANULACIONES SIN TICKET
          sqlCampos = "Terminal, SUM(Unidades) AS Uni, SUM(Total_Linea) AS Total"
@@ -206,7 +206,7 @@ Partial Class SalesReports
          For Each drAnulasNoTito In dtAnulasNoTito.Select
             ndxTerminal = TerminalMaintenanceValidator.akdy(drAnulasNoTito("Terminal"))
             ndxLinTerum += 1
-            Dita.aqje(ndxTerminal, ndxLinTerum, "ANULACIONES SIN EMISIÓN DE COMPROBANTE", drAnulasNoTito("Uni"), drAnulasNoTito("Total"), 0, ndxTipoMov, 6)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, "ANULACIONES SIN EMISIÓN DE COMPROBANTE", drAnulasNoTito("Uni"), drAnulasNoTito("Total"), 0, ndxTipoMov, 6)
          Next
          '------------------------------------- INVITACIONES
          sqlCampos = "Terminal, SUM(Unidades) AS Uni, SUM(Precio_teorico_Venta * Unidades) AS Total"
@@ -219,7 +219,7 @@ Partial Class SalesReports
          For Each drOPERINVI In dtOPERINVI.Select
             ndxTerminal = TerminalMaintenanceValidator.akdy(drOPERINVI("Terminal"))
             ndxLinTerum += 1
-            Dita.aqje(ndxTerminal, ndxLinTerum, "INVITACIONES", drOPERINVI("Uni"), drOPERINVI("Total"), 0, ndxTipoMov, 7)
+            Dita.AddDtEspecial41Row(ndxTerminal, ndxLinTerum, "INVITACIONES", drOPERINVI("Uni"), drOPERINVI("Total"), 0, ndxTipoMov, 7)
          Next
          AsignarParametro("xTitulo", Me.TituloListado, True)
          AsignarParametro("NombreDepar", lsNomDepart, True)

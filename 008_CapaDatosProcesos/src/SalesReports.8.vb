@@ -267,7 +267,7 @@ Partial Public Class SalesReports
 				Next
 				
 				nIda = nIda + 1
-				dtResumen.axgm(nIda, FechaMinima, nUniTot, nTotalTotal, 0, arrDeparBruto(n1), 0, 1, arrDeparDes(n1), "", "", 0)
+				dtResumen.AddDeparPlusRow(nIda, FechaMinima, nUniTot, nTotalTotal, 0, arrDeparBruto(n1), 0, 1, arrDeparDes(n1), "", "", 0)
 				nTotDomicilio = nTotDomicilio + nTotalTotal
 				
 				nUniTot = 0
@@ -315,7 +315,7 @@ Partial Public Class SalesReports
 				' A rate whose VAT sums to zero is left out of the table.
 				If arrTot(n) <> 0 Then
 					nIda = nIda + 1
-					dtIvaDepar.axgm(nIda, FechaMinima, arrIvaDepar(n), arrTot(n), 0, 0, 0, 2, "", "", "", 0)
+					dtIvaDepar.AddDeparPlusRow(nIda, FechaMinima, arrIvaDepar(n), arrTot(n), 0, 0, 0, 2, "", "", "", 0)
 				End If
 			
 			Next
@@ -363,7 +363,7 @@ Partial Public Class SalesReports
 				arrTotIvaDocu(rowCabeceraDocu.IVA5) = arrTotIvaDocu(rowCabeceraDocu.IVA5) + rowCabeceraDocu.Importe_IVA5
 				
 				nIda = nIda + 1
-				dtClientes.axgm(nIda, FechaMinima, rowCabeceraDocu.Codigo_Cliente, nTotDocu, 0, 0, 0, 3, rowCabeceraDocu.Nombre_Cliente, "", "", 0)
+				dtClientes.AddDeparPlusRow(nIda, FechaMinima, rowCabeceraDocu.Codigo_Cliente, nTotDocu, 0, 0, 0, 3, rowCabeceraDocu.Nombre_Cliente, "", "", 0)
 				
 			Next
 			
@@ -411,14 +411,14 @@ Partial Public Class SalesReports
 				arrTotIvaDocu(rowGesEspecial48IvaGes.Porcen_Iva5) = arrTotIvaDocu(rowGesEspecial48IvaGes.Porcen_Iva5) + rowGesEspecial48IvaGes.Impor5
 				
 				nIda = nIda + 1
-				dtClientes.axgm(nIda, FechaMinima, rowGesEspecial48IvaGes.Codigo_Cliente, nTotDocu, 0, 0, 0, 3, rowGesEspecial48IvaGes.Nombre_Comercial, "", "", 0)
+				dtClientes.AddDeparPlusRow(nIda, FechaMinima, rowGesEspecial48IvaGes.Codigo_Cliente, nTotDocu, 0, 0, 0, 3, rowGesEspecial48IvaGes.Nombre_Comercial, "", "", 0)
 				
 			Next
 			
 			For n1 As Integer = 0 To 99
 				If arrTotIvaDocu(n1) <> 0 Then
 					nIda = nIda + 1
-					dtIvaCliente.axgm(nIda, FechaMinima, arrIvaDocu(n1), arrTotIvaDocu(n1), 0, 0, 0, 4, "", "", "", 0)
+					dtIvaCliente.AddDeparPlusRow(nIda, FechaMinima, arrIvaDocu(n1), arrTotIvaDocu(n1), 0, 0, 0, 4, "", "", "", 0)
 				End If
 			Next
 			
@@ -431,7 +431,7 @@ Partial Public Class SalesReports
 					
 					nTotCargo = arrTot(n) - arrTotIvaDocu(n)
 					nIda = nIda + 1
-					dtIvaDiferencia.axgm(nIda, FechaMinima, arrIvaDepar(n), nTotCargo, 0, 0, 0, 4, "", "", "", 0)
+					dtIvaDiferencia.AddDeparPlusRow(nIda, FechaMinima, arrIvaDepar(n), nTotCargo, 0, 0, 0, 4, "", "", "", 0)
 					
 				End If
 				

@@ -282,7 +282,7 @@ Partial Public Class SalesReports
                         que(0).Numerico3 += criN1
                         que(0).NumericoInt1 += coa
                     Else
-                        tablaDepar.axfs(departamentos(j), zSQL.FechaMinima(), criT1, criT2, criN1, coa, perio0, perio2, nombresDepar(j), perio1, perio3, 0)
+                        tablaDepar.AddFpRow(departamentos(j), zSQL.FechaMinima(), criT1, criT2, criN1, coa, perio0, perio2, nombresDepar(j), perio1, perio3, 0)
                     End If
 
                     ' Reset per department so each row receives only its own department's sums.
@@ -373,7 +373,7 @@ Partial Public Class SalesReports
                         counter += 1
                         ' A slot first seen in period one starts with count 1 and amount equal to
                         ' this ticket. Its period-two fields start at 0.
-                        tablaHoras.axgm(perio2, zSQL.FechaMinima(), cab1.Total_Documento, hora, 0, 1, 0, perio0, franja, perio3, perio1, 0)
+                        tablaHoras.AddDeparPlusRow(perio2, zSQL.FechaMinima(), cab1.Total_Documento, hora, 0, 1, 0, perio0, franja, perio3, perio1, 0)
                     End If
 
                 Next
@@ -452,7 +452,7 @@ Partial Public Class SalesReports
                         counter += 1
                         ' A slot that appears only in the earlier period gets zero period-one
                         ' amount and count. Its period-two count is 1.
-                        tablaHoras.axgm(perio2, zSQL.FechaMinima(), 0, hora, cab2.Total_Documento, 0, 1, perio0, franja, perio3, perio1, 0)
+                        tablaHoras.AddDeparPlusRow(perio2, zSQL.FechaMinima(), 0, hora, cab2.Total_Documento, 0, 1, perio0, franja, perio3, perio1, 0)
                     End If
 
                 Next

@@ -228,7 +228,7 @@ Partial Public Class SalesReports2
                     ' Numerico5/6 = amounts, Numerico7/8 = percentage changes, Cadena1 =
                     ' description. The date is always FechaMinima, and Numerico4 and Numerico9
                     ' onwards are 0.
-                    DatasetAux.AgregarRegistro(NumeroLinea, CapaUtil.zSQL.FechaMinima, TempPLU(Contador), Unidade1, Unidade2, 0, Base1, Base2, Por1, Por2, 0, 0, 0, 0, 0, 0, 0, TempDesc(Contador), "", "", "", "", "", "", "", "", "")
+                    DatasetAux.AddGeneralRow(NumeroLinea, CapaUtil.zSQL.FechaMinima, TempPLU(Contador), Unidade1, Unidade2, 0, Base1, Base2, Por1, Por2, 0, 0, 0, 0, 0, 0, 0, TempDesc(Contador), "", "", "", "", "", "", "", "", "")
                 End If
                 ' The totals are reset per article so that one PLU's figures never carry into the
                 ' next.
@@ -367,7 +367,7 @@ Partial Public Class SalesReports2
                         NumeroLinea = NumeroLinea + 1
 
                         'Numerico1, Numerico2, Numerico3, Numerico4, Numerico5, Numerico6, Numerico7, Numerico8, Numerico9, Numerico10
-                        DatasetAux.AgregarRegistro(NumeroLinea, CapaUtil.zSQL.FechaMinima, TempPLU(Contador), Unidade1, Unidade2, 0, Importe1, Importe2, Por1, Por2, 0, 0, 0, 0, 0, 0, 0, TempDesc(Contador), "", "", "", "", "", "", "", "", "")
+                        DatasetAux.AddGeneralRow(NumeroLinea, CapaUtil.zSQL.FechaMinima, TempPLU(Contador), Unidade1, Unidade2, 0, Importe1, Importe2, Por1, Por2, 0, 0, 0, 0, 0, 0, 0, TempDesc(Contador), "", "", "", "", "", "", "", "", "")
                     End If
                 End If
                 ' Reset here, outside the non-zero check, so an article skipped for having no
@@ -452,7 +452,7 @@ Partial Public Class SalesReports2
                 End If
                 NumeroLineaAux = NumeroLineaAux + 1
                 'Numerico1, Numerico2, Numerico3, Numerico4, Numerico5, Numerico6, Numerico7, Numerico8, Numerico9, Numerico10
-                DatasetAux2.AgregarRegistro(NumeroLineaAux, CapaUtil.zSQL.FechaMinima, TempPLU(Contador), Unidade1, Unidade2, 0, Importe1, Importe2, Por1, Por2, 0, 0, 0, 0, 0, 0, 0, TempDesc(Contador), "", "", "", "", "", "", "", "", "")
+                DatasetAux2.AddGeneralRow(NumeroLineaAux, CapaUtil.zSQL.FechaMinima, TempPLU(Contador), Unidade1, Unidade2, 0, Importe1, Importe2, Por1, Por2, 0, 0, 0, 0, 0, 0, 0, TempDesc(Contador), "", "", "", "", "", "", "", "", "")
                 Unidade1 = 0
                 Unidade2 = 0
                 Importe1 = 0
@@ -531,7 +531,7 @@ Partial Public Class SalesReports2
                 End If
                 NumeroLineaAux = NumeroLineaAux + 1
                 'Numerico1, Numerico2, Numerico3, Numerico4, Numerico5, Numerico6, Numerico7, Numerico8, Numerico9, Numerico10
-                DatasetAux3.AgregarRegistro(NumeroLineaAux, CapaUtil.zSQL.FechaMinima, TempPLU(Contador), Unidade1, Unidade2, 0, Importe1, Importe2, Por1, Por2, 0, 0, 0, 0, 0, 0, 0, TempDesc(Contador), "", "", "", "", "", "", "", "", "")
+                DatasetAux3.AddGeneralRow(NumeroLineaAux, CapaUtil.zSQL.FechaMinima, TempPLU(Contador), Unidade1, Unidade2, 0, Importe1, Importe2, Por1, Por2, 0, 0, 0, 0, 0, 0, 0, TempDesc(Contador), "", "", "", "", "", "", "", "", "")
                 Unidade1 = 0
                 Unidade2 = 0
                 Importe1 = 0
@@ -543,14 +543,14 @@ Partial Public Class SalesReports2
             For Each Linea2 In DatasetAux2.Select("", "Numerico1")  ' Se agrega a la que tiene todo lo de los tickets
                 NumeroLinea = NumeroLinea + 1
                 With DatasetAux
-                    .AgregarRegistro(NumeroLinea, CapaUtil.zSQL.FechaMinima, Linea2.Numerico1, Linea2.Numerico2, Linea2.Numerico3, 0, Linea2.Numerico5, Linea2.Numerico6, Linea2.Numerico7, Linea2.Numerico8, 0, 0, 0, 0, 0, 0, 0, Linea2.Cadena1, "", "", "", "", "", "", "", "", "")
+                    .AddGeneralRow(NumeroLinea, CapaUtil.zSQL.FechaMinima, Linea2.Numerico1, Linea2.Numerico2, Linea2.Numerico3, 0, Linea2.Numerico5, Linea2.Numerico6, Linea2.Numerico7, Linea2.Numerico8, 0, 0, 0, 0, 0, 0, 0, Linea2.Cadena1, "", "", "", "", "", "", "", "", "")
                 End With
             Next
 
             For Each Linea2 In DatasetAux3.Select("", "Numerico1")  ' Se agrega a la que tiene todo lo de los tickets
                 NumeroLinea = NumeroLinea + 1
                 With DatasetAux
-                    .AgregarRegistro(NumeroLinea, CapaUtil.zSQL.FechaMinima, Linea2.Numerico1, Linea2.Numerico2, Linea2.Numerico3, 0, Linea2.Numerico5, Linea2.Numerico6, Linea2.Numerico7, Linea2.Numerico8, 0, 0, 0, 0, 0, 0, 0, Linea2.Cadena1, "", "", "", "", "", "", "", "", "")
+                    .AddGeneralRow(NumeroLinea, CapaUtil.zSQL.FechaMinima, Linea2.Numerico1, Linea2.Numerico2, Linea2.Numerico3, 0, Linea2.Numerico5, Linea2.Numerico6, Linea2.Numerico7, Linea2.Numerico8, 0, 0, 0, 0, 0, 0, 0, Linea2.Cadena1, "", "", "", "", "", "", "", "", "")
                 End With
             Next
 

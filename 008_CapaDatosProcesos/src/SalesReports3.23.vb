@@ -197,7 +197,7 @@ Partial Public Class SalesReports3
                             ReDim Preserve zDescrPLUs(zNumPLUs)
                         End If
                         zPLUs(zNumPLUs) = zPLU
-                        If Not zDtsPLUs.aypz() Then
+                        If Not zDtsPLUs.IsDescripcionPLUNull() Then
                             zDescrPLUs(zNumPLUs) = zDtsPLUs.DescripcionPLU
                         Else
                             ' When aypz() is true, the translated label replaces the article

@@ -214,13 +214,13 @@ Partial Public Class SalesReports3
 
                     ' Nombre can be null because Camareros is joined with LEFT OUTER JOIN. When
                     ' ayph() is true, an empty name is stored instead.
-                    If RowT.ayph() = False Then
+                    If RowT.IsNombreNull() = False Then
                         Nom_Emp_Ant = RowT.Nombre
                     Else
                         Nom_Emp_Ant = ""
                     End If
 
-                    If RowT.aypi() = False Then
+                    If RowT.IsDescripcionNull() = False Then
                         Desc_PLU_Ant = RowT.Descripcion
                     Else
                         Desc_PLU_Ant = ""

@@ -318,7 +318,7 @@ Partial Public Class SalesReports3
                         ReDim Preserve Departamentos(n), NomDepartamentos(n)
                     End If
                     Departamentos(n) = clave
-                    If Not Row.Departamento_esnull Then
+                    If Not Row.IsDepartamentoNull Then
                         NomDepartamentos(n) = Row.Nom_Depar
                     Else
                         NomDepartamentos(n) = ""
@@ -347,7 +347,7 @@ Partial Public Class SalesReports3
                             ReDim Preserve Departamentos(n), NomDepartamentos(n)
                         End If
                         Departamentos(n) = clave
-                        If Not Row.Departamento_Aux_Combinado_esnull Then
+                        If Not Row.IsDepartamento_Aux_CombinadoNull Then
                             NomDepartamentos(n) = Row.Nom_Depar_Aux
                         Else
                             NomDepartamentos(n) = ""

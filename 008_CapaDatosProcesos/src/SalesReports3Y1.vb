@@ -472,7 +472,7 @@ Partial Public Class SalesReports3
                 For i As Int32 = 1 To 99
                     If aAr_mat_Imp1(i) > 0 Then
 
-                        s_Iva.axgc(i, zSQL.FechaMinima, aAr_mat_Imp1(i), aAr_mat_Imp2(i), 0, _
+                        s_Iva.AddIvaRow(i, zSQL.FechaMinima, aAr_mat_Imp1(i), aAr_mat_Imp2(i), 0, _
                                     0, 0, 0, aArMatImp2D(i), " ", " ", 0)
 
                     End If

@@ -47,16 +47,16 @@ Partial Public Class SalesReports
 
             contador += 1
             ' Heading rows pass 1 in the eleventh argument, while detail rows pass 0.
-            tabla_amortizacion_IVA_Recargo.AgregarFila(contador, 0, "Operaciones en Régimen General", "", 0, 0, "", 0, 0, 0, 1, 1)
+            tabla_amortizacion_IVA_Recargo.AddComisionesRow(contador, 0, "Operaciones en Régimen General", "", 0, 0, "", 0, 0, 0, 1, 1)
 
             id_CaracteresMix += 1
-            tabla_amortizacion_IVA_Recargo.AgregarFila(id_CaracteresMix, 0, "Operaciones en Recargo de Equivalencia o Régimen Simplificado", "", 0, 0, "", 0, 0, 0, 1, 2)
+            tabla_amortizacion_IVA_Recargo.AddComisionesRow(id_CaracteresMix, 0, "Operaciones en Recargo de Equivalencia o Régimen Simplificado", "", 0, 0, "", 0, 0, 0, 1, 2)
 
             id_CaracteresCom1 += 1
-            tabla_amortizacion_IVA_Recargo.AgregarFila(id_CaracteresCom1, 0, "Operaciones Exentas", "", 0, 0, "", 0, 0, 0, 1, 3)
+            tabla_amortizacion_IVA_Recargo.AddComisionesRow(id_CaracteresCom1, 0, "Operaciones Exentas", "", 0, 0, "", 0, 0, 0, 1, 3)
 
             id_CaracteresCom2 += 1
-            tabla_amortizacion_IVA_Recargo.AgregarFila(id_CaracteresCom2, 0, "Total Agrupado", "", 0, 0, "", 0, 0, 0, 1, 4)
+            tabla_amortizacion_IVA_Recargo.AddComisionesRow(id_CaracteresCom2, 0, "Total Agrupado", "", 0, 0, "", 0, 0, 0, 1, 4)
 
             ' Each remaining rate adds one row to the general section, one to the surcharge
             ' section and one to the total section.
@@ -69,7 +69,7 @@ Partial Public Class SalesReports
                 aux(6) = ReembolsosAgrupados(iEntrada).Cuota_Recargo_General
 
                 contador += 1
-                tabla_amortizacion_IVA_Recargo.AgregarFila(contador, aux(1), "", "", aux(2), aux(3), "", aux(4), aux(5), aux(6), 0, 1)
+                tabla_amortizacion_IVA_Recargo.AddComisionesRow(contador, aux(1), "", "", aux(2), aux(3), "", aux(4), aux(5), aux(6), 0, 1)
 
                 aux(1) = ReembolsosAgrupados(iEntrada).Porcentaje_IVA
                 aux(2) = ReembolsosAgrupados(iEntrada).Base_RE
@@ -78,7 +78,7 @@ Partial Public Class SalesReports
                 aux(5) = ReembolsosAgrupados(iEntrada).Porcentaje_Recargo
                 aux(6) = ReembolsosAgrupados(iEntrada).Cuota_Recargo_RE
                 id_CaracteresMix += 1
-                tabla_amortizacion_IVA_Recargo.AgregarFila(id_CaracteresMix, aux(1), "", "", aux(2), aux(3), "", aux(4), aux(5), aux(6), 0, 2)
+                tabla_amortizacion_IVA_Recargo.AddComisionesRow(id_CaracteresMix, aux(1), "", "", aux(2), aux(3), "", aux(4), aux(5), aux(6), 0, 2)
 
                 aux(1) = ReembolsosAgrupados(iEntrada).Porcentaje_IVA
                 aux(2) = ReembolsosAgrupados(iEntrada).Base_Total
@@ -87,7 +87,7 @@ Partial Public Class SalesReports
                 aux(5) = ReembolsosAgrupados(iEntrada).Porcentaje_Recargo
                 aux(6) = ReembolsosAgrupados(iEntrada).Cuota_Recargo_Total
                 id_CaracteresCom2 += 1
-                tabla_amortizacion_IVA_Recargo.AgregarFila(id_CaracteresCom2, aux(1), "", "", aux(2), aux(3), "", aux(4), aux(5), aux(6), 0, 4)
+                tabla_amortizacion_IVA_Recargo.AddComisionesRow(id_CaracteresCom2, aux(1), "", "", aux(2), aux(3), "", aux(4), aux(5), aux(6), 0, 4)
             Next
 
             ' The exempt section has a single row: base equals total and tax is zero. This is 0
@@ -98,7 +98,7 @@ Partial Public Class SalesReports
             aux(4) = Importe_BaseImponible_0_Recargo_EQ_0
 
             id_CaracteresCom1 += 1
-            tabla_amortizacion_IVA_Recargo.AgregarFila(id_CaracteresCom1, aux(1), "", "", aux(2), aux(3), "", aux(4), 0, 0, 0, 3)
+            tabla_amortizacion_IVA_Recargo.AddComisionesRow(id_CaracteresCom1, aux(1), "", "", aux(2), aux(3), "", aux(4), 0, 0, 0, 3)
             aux(1) = 0
             aux(2) = Importe_BaseImponible_0_Recargo_EQ_0
             aux(3) = 0
@@ -106,7 +106,7 @@ Partial Public Class SalesReports
 
             ' The fixed id 299 is lower than every other id in section 4, whose rows start at 301.
             id_CaracteresCom2 = 299
-            tabla_amortizacion_IVA_Recargo.AgregarFila(id_CaracteresCom2, aux(1), "", "", aux(2), aux(3), "", aux(4), 0, 0, 0, 4)
+            tabla_amortizacion_IVA_Recargo.AddComisionesRow(id_CaracteresCom2, aux(1), "", "", aux(2), aux(3), "", aux(4), 0, 0, 0, 4)
 
             tabla_amortizacion_IVA_Recargo.AcceptChanges()
 

@@ -220,7 +220,7 @@ Inherits ParameterListing
             wPlu_Aux = rrDg.PLU_Aux_Combinado
 
             If rrDg.PLU_Aux_Combinado = 0 Then
-                If rrDg.ayqa() = False Then
+                If rrDg.IsDescripcionPLUNull() = False Then
                     wDescripcion = rrDg.DescripcionPLU
                 Else
                     wDescripcion = "**" & Traduc(13192) & "**"
@@ -688,7 +688,7 @@ Inherits ParameterListing
             wPlu_Aux = rrDg.PLU_Aux_Combinado
 
             If rrDg.PLU_Aux_Combinado = 0 Then
-                If rrDg.ayqa() = False Then
+                If rrDg.IsDescripcionPLUNull() = False Then
                     wDescripcion = rrDg.DescripcionPLU
                 Else
                     wDescripcion = "**" & Traduc(13192) & "**"
