@@ -207,10 +207,10 @@ Public Class ReportParametersForm
         Criterios.OpeningDate = r_zEUsuarioCriteries.OpeningDate
         Criterios.ClosingDate = r_zEUsuarioCriteries.ClosingDate
         Criterios.OpeningDescription = r_zEUsuarioCriteries.OpeningDescription
-        Criterios.OpeningQuantity = r_zEUsuarioCriteries.OpeningQuantity
+        Criterios.OpeningBalance = r_zEUsuarioCriteries.OpeningBalance
         Criterios.IsVisible = r_zEUsuarioCriteries.IsVisible
         Criterios.IsSelected = r_zEUsuarioCriteries.IsSelected
-        Criterios.IsIncluded = r_zEUsuarioCriteries.IsIncluded
+        Criterios.IsClosed = r_zEUsuarioCriteries.IsClosed
         Criterios.Notes = r_zEUsuarioCriteries.Notes
 
         Importe = g_Importe
@@ -273,7 +273,7 @@ Public Class ReportParametersForm
                 r_zEUsuarioCriteries.OpeningTotal = TerminalValue.ValueDecimal
                 r_zEUsuarioCriteries.OpeningDate = DateValue.ValueDateTime
                 r_zEUsuarioCriteries.OpeningDescription = ShiftValue.Text
-                r_zEUsuarioCriteries.OpeningQuantity = EmployeeValue.ValueDecimal
+                r_zEUsuarioCriteries.OpeningBalance = EmployeeValue.ValueDecimal
             End If
         End If
 
@@ -349,7 +349,7 @@ Public Class ReportParametersForm
                 'incluir lineas dos por uno
                 r_zEUsuarioCriteries.IsSelected = TwoForOneLinesCheck.Checked
                 'incluir lineas VIP
-                r_zEUsuarioCriteries.IsIncluded = VipLinesCheck.Checked
+                r_zEUsuarioCriteries.IsClosed = VipLinesCheck.Checked
             End If
             If AppConfiguration.IsManagedPackageEnabled() OrElse AppConfiguration.IsLastMinutePackageEnabled() OrElse AppConfiguration.IsPackageFeatureEnabled() Then
                 'incluir lineas hora feliz
@@ -357,7 +357,7 @@ Public Class ReportParametersForm
                 ' no incluir lineas dos por uno
                 r_zEUsuarioCriteries.IsSelected = False
                 ' no incluir lineas VIP
-                r_zEUsuarioCriteries.IsIncluded = False
+                r_zEUsuarioCriteries.IsClosed = False
             End If
         End If
         If g_tipo_analisicoste = 14 Then

@@ -413,6 +413,36 @@ Partial Public Class DsStock
     Partial Public Class VistaReposicionTyCDataTable
         Inherits Global.System.Data.TypedTableBase(Of VistaReposicionTyCRow)
 
+        Private columnAlmacen As Global.System.Data.DataColumn
+
+        Private columnArticulo As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnD1 As Global.System.Data.DataColumn
+
+        Private columnD2 As Global.System.Data.DataColumn
+
+        Private columnD3 As Global.System.Data.DataColumn
+
+        Private columnExpr1 As Global.System.Data.DataColumn
+
+        Private columnExpr2 As Global.System.Data.DataColumn
+
+        Private columnExpr3 As Global.System.Data.DataColumn
+
+        Private columnSA As Global.System.Data.DataColumn
+
+        Private columnStock_Minimo As Global.System.Data.DataColumn
+
+        Private columnStock_Maximo As Global.System.Data.DataColumn
+
+        Private columnProveedor_Por_Defecto As Global.System.Data.DataColumn
+
+        Private columnCodFamilia As Global.System.Data.DataColumn
+
+        Private columnCod_Depto_Venta As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "VistaReposicionTyC"
@@ -436,6 +466,96 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property AlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property D1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD1
+            End Get
+        End Property
+
+        Public ReadOnly Property D2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD2
+            End Get
+        End Property
+
+        Public ReadOnly Property D3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD3
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr1
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr2
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr3
+            End Get
+        End Property
+
+        Public ReadOnly Property SAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSA
+            End Get
+        End Property
+
+        Public ReadOnly Property Stock_MinimoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStock_Minimo
+            End Get
+        End Property
+
+        Public ReadOnly Property Stock_MaximoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStock_Maximo
+            End Get
+        End Property
+
+        Public ReadOnly Property Proveedor_Por_DefectoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProveedor_Por_Defecto
+            End Get
+        End Property
+
+        Public ReadOnly Property CodFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property Cod_Depto_VentaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCod_Depto_Venta
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -462,6 +582,14 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddVistaReposicionTyCRow(ByVal Almacen As Decimal, ByVal Articulo As Decimal, ByVal Descripcion As String, ByVal D1 As Decimal, ByVal D2 As Decimal, ByVal D3 As Decimal, ByVal Expr1 As String, ByVal Expr2 As String, ByVal Expr3 As String, ByVal SA As Decimal, ByVal Stock_Minimo As Decimal, ByVal Stock_Maximo As Decimal, ByVal Proveedor_Por_Defecto As Decimal, ByVal CodFamilia As Decimal, ByVal Cod_Depto_Venta As Decimal) As VistaReposicionTyCRow
+            Dim rowVistaReposicionTyCRow As VistaReposicionTyCRow = CType(Me.NewRow,VistaReposicionTyCRow)
+            Dim columnValuesArray() As Object = New Object() {Almacen, Articulo, Descripcion, D1, D2, D3, Expr1, Expr2, Expr3, SA, Stock_Minimo, Stock_Maximo, Proveedor_Por_Defecto, CodFamilia, Cod_Depto_Venta}
+            rowVistaReposicionTyCRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowVistaReposicionTyCRow)
+            Return rowVistaReposicionTyCRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As VistaReposicionTyCDataTable = CType(MyBase.Clone,VistaReposicionTyCDataTable)
             cln.InitVars
@@ -473,9 +601,54 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnAlmacen = MyBase.Columns("Almacen")
+            Me.columnArticulo = MyBase.Columns("Articulo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnD1 = MyBase.Columns("D1")
+            Me.columnD2 = MyBase.Columns("D2")
+            Me.columnD3 = MyBase.Columns("D3")
+            Me.columnExpr1 = MyBase.Columns("Expr1")
+            Me.columnExpr2 = MyBase.Columns("Expr2")
+            Me.columnExpr3 = MyBase.Columns("Expr3")
+            Me.columnSA = MyBase.Columns("SA")
+            Me.columnStock_Minimo = MyBase.Columns("Stock_Minimo")
+            Me.columnStock_Maximo = MyBase.Columns("Stock_Maximo")
+            Me.columnProveedor_Por_Defecto = MyBase.Columns("Proveedor_Por_Defecto")
+            Me.columnCodFamilia = MyBase.Columns("CodFamilia")
+            Me.columnCod_Depto_Venta = MyBase.Columns("Cod_Depto_Venta")
         End Sub
 
         Private Sub InitClass()
+            Me.columnAlmacen = New Global.System.Data.DataColumn("Almacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmacen)
+            Me.columnArticulo = New Global.System.Data.DataColumn("Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArticulo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnD1 = New Global.System.Data.DataColumn("D1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD1)
+            Me.columnD2 = New Global.System.Data.DataColumn("D2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD2)
+            Me.columnD3 = New Global.System.Data.DataColumn("D3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD3)
+            Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr1)
+            Me.columnExpr2 = New Global.System.Data.DataColumn("Expr2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr2)
+            Me.columnExpr3 = New Global.System.Data.DataColumn("Expr3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr3)
+            Me.columnSA = New Global.System.Data.DataColumn("SA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSA)
+            Me.columnStock_Minimo = New Global.System.Data.DataColumn("Stock_Minimo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStock_Minimo)
+            Me.columnStock_Maximo = New Global.System.Data.DataColumn("Stock_Maximo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStock_Maximo)
+            Me.columnProveedor_Por_Defecto = New Global.System.Data.DataColumn("Proveedor_Por_Defecto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProveedor_Por_Defecto)
+            Me.columnCodFamilia = New Global.System.Data.DataColumn("CodFamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodFamilia)
+            Me.columnCod_Depto_Venta = New Global.System.Data.DataColumn("Cod_Depto_Venta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Depto_Venta)
         End Sub
 
         Public Function NewVistaReposicionTyCRow() As VistaReposicionTyCRow
@@ -523,6 +696,320 @@ Partial Public Class DsStock
             MyBase.New(rb)
             Me.tableVistaReposicionTyC = CType(Me.Table,VistaReposicionTyCDataTable)
         End Sub
+        Public Property Almacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.AlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.AlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Articulo' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property D1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.D1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D1' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.D1Column) = value
+            End Set
+        End Property
+
+        Public Property D2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.D2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D2' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.D2Column) = value
+            End Set
+        End Property
+
+        Public Property D3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.D3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D3' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.D3Column) = value
+            End Set
+        End Property
+
+        Public Property Expr1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.Expr1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr1' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.Expr1Column) = value
+            End Set
+        End Property
+
+        Public Property Expr2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.Expr2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr2' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.Expr2Column) = value
+            End Set
+        End Property
+
+        Public Property Expr3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.Expr3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr3' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.Expr3Column) = value
+            End Set
+        End Property
+
+        Public Property SA() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.SAColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SA' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.SAColumn) = value
+            End Set
+        End Property
+
+        Public Property Stock_Minimo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.Stock_MinimoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Stock_Minimo' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.Stock_MinimoColumn) = value
+            End Set
+        End Property
+
+        Public Property Stock_Maximo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.Stock_MaximoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Stock_Maximo' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.Stock_MaximoColumn) = value
+            End Set
+        End Property
+
+        Public Property Proveedor_Por_Defecto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.Proveedor_Por_DefectoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Proveedor_Por_Defecto' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.Proveedor_Por_DefectoColumn) = value
+            End Set
+        End Property
+
+        Public Property CodFamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.CodFamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodFamilia' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.CodFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property Cod_Depto_Venta() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaReposicionTyC.Cod_Depto_VentaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Depto_Venta' in table 'VistaReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaReposicionTyC.Cod_Depto_VentaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.AlmacenColumn)
+        End Function
+
+        Public Sub SetAlmacenNull()
+            Me(Me.tableVistaReposicionTyC.AlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.ArticuloColumn)
+        End Function
+
+        Public Sub SetArticuloNull()
+            Me(Me.tableVistaReposicionTyC.ArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableVistaReposicionTyC.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsD1Null() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.D1Column)
+        End Function
+
+        Public Sub SetD1Null()
+            Me(Me.tableVistaReposicionTyC.D1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsD2Null() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.D2Column)
+        End Function
+
+        Public Sub SetD2Null()
+            Me(Me.tableVistaReposicionTyC.D2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsD3Null() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.D3Column)
+        End Function
+
+        Public Sub SetD3Null()
+            Me(Me.tableVistaReposicionTyC.D3Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsExpr1Null() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.Expr1Column)
+        End Function
+
+        Public Sub SetExpr1Null()
+            Me(Me.tableVistaReposicionTyC.Expr1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsExpr2Null() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.Expr2Column)
+        End Function
+
+        Public Sub SetExpr2Null()
+            Me(Me.tableVistaReposicionTyC.Expr2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsExpr3Null() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.Expr3Column)
+        End Function
+
+        Public Sub SetExpr3Null()
+            Me(Me.tableVistaReposicionTyC.Expr3Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSANull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.SAColumn)
+        End Function
+
+        Public Sub SetSANull()
+            Me(Me.tableVistaReposicionTyC.SAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStock_MinimoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.Stock_MinimoColumn)
+        End Function
+
+        Public Sub SetStock_MinimoNull()
+            Me(Me.tableVistaReposicionTyC.Stock_MinimoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStock_MaximoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.Stock_MaximoColumn)
+        End Function
+
+        Public Sub SetStock_MaximoNull()
+            Me(Me.tableVistaReposicionTyC.Stock_MaximoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsProveedor_Por_DefectoNull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.Proveedor_Por_DefectoColumn)
+        End Function
+
+        Public Sub SetProveedor_Por_DefectoNull()
+            Me(Me.tableVistaReposicionTyC.Proveedor_Por_DefectoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodFamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.CodFamiliaColumn)
+        End Function
+
+        Public Sub SetCodFamiliaNull()
+            Me(Me.tableVistaReposicionTyC.CodFamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCod_Depto_VentaNull() As Boolean
+            Return Me.IsNull(Me.tableVistaReposicionTyC.Cod_Depto_VentaColumn)
+        End Function
+
+        Public Sub SetCod_Depto_VentaNull()
+            Me(Me.tableVistaReposicionTyC.Cod_Depto_VentaColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
 
     Public Class VistaReposicionTyCRowChangeEvent
@@ -554,6 +1041,26 @@ Partial Public Class DsStock
     Partial Public Class DTStockDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTStockRow)
 
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnCodArticulo As Global.System.Data.DataColumn
+
+        Private columnAlmacen As Global.System.Data.DataColumn
+
+        Private columnAlmacen2 As Global.System.Data.DataColumn
+
+        Private columnTipoSI As Global.System.Data.DataColumn
+
+        Private columnIndiceCoeficiente As Global.System.Data.DataColumn
+
+        Private columnUds As Global.System.Data.DataColumn
+
+        Private columnPrecio As Global.System.Data.DataColumn
+
+        Private columnDto As Global.System.Data.DataColumn
+
+        Private columnTotal As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTStock"
@@ -577,6 +1084,66 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property CodArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property AlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property Almacen2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmacen2
+            End Get
+        End Property
+
+        Public ReadOnly Property TipoSIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipoSI
+            End Get
+        End Property
+
+        Public ReadOnly Property IndiceCoeficienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIndiceCoeficiente
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUds
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecio
+            End Get
+        End Property
+
+        Public ReadOnly Property DtoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDto
+            End Get
+        End Property
+
+        Public ReadOnly Property TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotal
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -603,6 +1170,14 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDTStockRow(ByVal Fecha As Date, ByVal CodArticulo As Decimal, ByVal Almacen As Decimal, ByVal Almacen2 As Decimal, ByVal TipoSI As Decimal, ByVal IndiceCoeficiente As Decimal, ByVal Uds As Decimal, ByVal Precio As Decimal, ByVal Dto As Decimal, ByVal Total As Decimal) As DTStockRow
+            Dim rowDTStockRow As DTStockRow = CType(Me.NewRow,DTStockRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha, CodArticulo, Almacen, Almacen2, TipoSI, IndiceCoeficiente, Uds, Precio, Dto, Total}
+            rowDTStockRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTStockRow)
+            Return rowDTStockRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DTStockDataTable = CType(MyBase.Clone,DTStockDataTable)
             cln.InitVars
@@ -614,9 +1189,39 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnCodArticulo = MyBase.Columns("CodArticulo")
+            Me.columnAlmacen = MyBase.Columns("Almacen")
+            Me.columnAlmacen2 = MyBase.Columns("Almacen2")
+            Me.columnTipoSI = MyBase.Columns("TipoSI")
+            Me.columnIndiceCoeficiente = MyBase.Columns("IndiceCoeficiente")
+            Me.columnUds = MyBase.Columns("Uds")
+            Me.columnPrecio = MyBase.Columns("Precio")
+            Me.columnDto = MyBase.Columns("Dto")
+            Me.columnTotal = MyBase.Columns("Total")
         End Sub
 
         Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnCodArticulo = New Global.System.Data.DataColumn("CodArticulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodArticulo)
+            Me.columnAlmacen = New Global.System.Data.DataColumn("Almacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmacen)
+            Me.columnAlmacen2 = New Global.System.Data.DataColumn("Almacen2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmacen2)
+            Me.columnTipoSI = New Global.System.Data.DataColumn("TipoSI", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoSI)
+            Me.columnIndiceCoeficiente = New Global.System.Data.DataColumn("IndiceCoeficiente", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIndiceCoeficiente)
+            Me.columnUds = New Global.System.Data.DataColumn("Uds", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUds)
+            Me.columnPrecio = New Global.System.Data.DataColumn("Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecio)
+            Me.columnDto = New Global.System.Data.DataColumn("Dto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDto)
+            Me.columnTotal = New Global.System.Data.DataColumn("Total", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotal)
         End Sub
 
         Public Function NewDTStockRow() As DTStockRow
@@ -664,6 +1269,215 @@ Partial Public Class DsStock
             MyBase.New(rb)
             Me.tableDTStock = CType(Me.Table,DTStockDataTable)
         End Sub
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Property CodArticulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.CodArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodArticulo' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.CodArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Almacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.AlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.AlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property Almacen2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.Almacen2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen2' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.Almacen2Column) = value
+            End Set
+        End Property
+
+        Public Property TipoSI() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.TipoSIColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoSI' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.TipoSIColumn) = value
+            End Set
+        End Property
+
+        Public Property IndiceCoeficiente() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.IndiceCoeficienteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IndiceCoeficiente' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.IndiceCoeficienteColumn) = value
+            End Set
+        End Property
+
+        Public Property Uds() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.UdsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.UdsColumn) = value
+            End Set
+        End Property
+
+        Public Property Precio() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.PrecioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Precio' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.PrecioColumn) = value
+            End Set
+        End Property
+
+        Public Property Dto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.DtoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.DtoColumn) = value
+            End Set
+        End Property
+
+        Public Property Total() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTStock.TotalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total' in table 'DTStock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTStock.TotalColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechaNull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.FechaColumn)
+        End Function
+
+        Public Sub SetFechaNull()
+            Me(Me.tableDTStock.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.CodArticuloColumn)
+        End Function
+
+        Public Sub SetCodArticuloNull()
+            Me(Me.tableDTStock.CodArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.AlmacenColumn)
+        End Function
+
+        Public Sub SetAlmacenNull()
+            Me(Me.tableDTStock.AlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAlmacen2Null() As Boolean
+            Return Me.IsNull(Me.tableDTStock.Almacen2Column)
+        End Function
+
+        Public Sub SetAlmacen2Null()
+            Me(Me.tableDTStock.Almacen2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTipoSINull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.TipoSIColumn)
+        End Function
+
+        Public Sub SetTipoSINull()
+            Me(Me.tableDTStock.TipoSIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsIndiceCoeficienteNull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.IndiceCoeficienteColumn)
+        End Function
+
+        Public Sub SetIndiceCoeficienteNull()
+            Me(Me.tableDTStock.IndiceCoeficienteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsNull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.UdsColumn)
+        End Function
+
+        Public Sub SetUdsNull()
+            Me(Me.tableDTStock.UdsColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrecioNull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.PrecioColumn)
+        End Function
+
+        Public Sub SetPrecioNull()
+            Me(Me.tableDTStock.PrecioColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDtoNull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.DtoColumn)
+        End Function
+
+        Public Sub SetDtoNull()
+            Me(Me.tableDTStock.DtoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTotalNull() As Boolean
+            Return Me.IsNull(Me.tableDTStock.TotalColumn)
+        End Function
+
+        Public Sub SetTotalNull()
+            Me(Me.tableDTStock.TotalColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
 
     Public Class DTStockRowChangeEvent
@@ -695,6 +1509,30 @@ Partial Public Class DsStock
     Partial Public Class DTDesgloseDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTDesgloseRow)
 
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnCodArticulo As Global.System.Data.DataColumn
+
+        Private columnAlmacen As Global.System.Data.DataColumn
+
+        Private columnES As Global.System.Data.DataColumn
+
+        Private columnTipoSI As Global.System.Data.DataColumn
+
+        Private columnNumero As Global.System.Data.DataColumn
+
+        Private columnIndiceCoeficiente As Global.System.Data.DataColumn
+
+        Private columnUdsTotales As Global.System.Data.DataColumn
+
+        Private columnUdsRegalo As Global.System.Data.DataColumn
+
+        Private columnPrecio As Global.System.Data.DataColumn
+
+        Private columnDto As Global.System.Data.DataColumn
+
+        Private columnTotal As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTDesglose"
@@ -718,6 +1556,78 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property CodArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property AlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property ESColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnES
+            End Get
+        End Property
+
+        Public ReadOnly Property TipoSIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipoSI
+            End Get
+        End Property
+
+        Public ReadOnly Property NumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumero
+            End Get
+        End Property
+
+        Public ReadOnly Property IndiceCoeficienteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIndiceCoeficiente
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsTotalesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUdsTotales
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsRegaloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUdsRegalo
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecio
+            End Get
+        End Property
+
+        Public ReadOnly Property DtoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDto
+            End Get
+        End Property
+
+        Public ReadOnly Property TotalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotal
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -744,6 +1654,14 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDTDesgloseRow(ByVal Fecha As Date, ByVal CodArticulo As Decimal, ByVal Almacen As Decimal, ByVal ES As Decimal, ByVal TipoSI As Decimal, ByVal Numero As Decimal, ByVal IndiceCoeficiente As Decimal, ByVal UdsTotales As Decimal, ByVal UdsRegalo As Decimal, ByVal Precio As Decimal, ByVal Dto As Decimal, ByVal Total As Decimal) As DTDesgloseRow
+            Dim rowDTDesgloseRow As DTDesgloseRow = CType(Me.NewRow,DTDesgloseRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha, CodArticulo, Almacen, ES, TipoSI, Numero, IndiceCoeficiente, UdsTotales, UdsRegalo, Precio, Dto, Total}
+            rowDTDesgloseRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTDesgloseRow)
+            Return rowDTDesgloseRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DTDesgloseDataTable = CType(MyBase.Clone,DTDesgloseDataTable)
             cln.InitVars
@@ -755,9 +1673,45 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnCodArticulo = MyBase.Columns("CodArticulo")
+            Me.columnAlmacen = MyBase.Columns("Almacen")
+            Me.columnES = MyBase.Columns("ES")
+            Me.columnTipoSI = MyBase.Columns("TipoSI")
+            Me.columnNumero = MyBase.Columns("Numero")
+            Me.columnIndiceCoeficiente = MyBase.Columns("IndiceCoeficiente")
+            Me.columnUdsTotales = MyBase.Columns("UdsTotales")
+            Me.columnUdsRegalo = MyBase.Columns("UdsRegalo")
+            Me.columnPrecio = MyBase.Columns("Precio")
+            Me.columnDto = MyBase.Columns("Dto")
+            Me.columnTotal = MyBase.Columns("Total")
         End Sub
 
         Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnCodArticulo = New Global.System.Data.DataColumn("CodArticulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodArticulo)
+            Me.columnAlmacen = New Global.System.Data.DataColumn("Almacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmacen)
+            Me.columnES = New Global.System.Data.DataColumn("ES", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnES)
+            Me.columnTipoSI = New Global.System.Data.DataColumn("TipoSI", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoSI)
+            Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumero)
+            Me.columnIndiceCoeficiente = New Global.System.Data.DataColumn("IndiceCoeficiente", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIndiceCoeficiente)
+            Me.columnUdsTotales = New Global.System.Data.DataColumn("UdsTotales", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUdsTotales)
+            Me.columnUdsRegalo = New Global.System.Data.DataColumn("UdsRegalo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUdsRegalo)
+            Me.columnPrecio = New Global.System.Data.DataColumn("Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecio)
+            Me.columnDto = New Global.System.Data.DataColumn("Dto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDto)
+            Me.columnTotal = New Global.System.Data.DataColumn("Total", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotal)
         End Sub
 
         Public Function NewDTDesgloseRow() As DTDesgloseRow
@@ -804,6 +1758,257 @@ Partial Public Class DsStock
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDTDesglose = CType(Me.Table,DTDesgloseDataTable)
+        End Sub
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Property CodArticulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.CodArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodArticulo' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.CodArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Almacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.AlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.AlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property ES() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.ESColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ES' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.ESColumn) = value
+            End Set
+        End Property
+
+        Public Property TipoSI() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.TipoSIColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoSI' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.TipoSIColumn) = value
+            End Set
+        End Property
+
+        Public Property Numero() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.NumeroColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Numero' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.NumeroColumn) = value
+            End Set
+        End Property
+
+        Public Property IndiceCoeficiente() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.IndiceCoeficienteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IndiceCoeficiente' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.IndiceCoeficienteColumn) = value
+            End Set
+        End Property
+
+        Public Property UdsTotales() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.UdsTotalesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UdsTotales' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.UdsTotalesColumn) = value
+            End Set
+        End Property
+
+        Public Property UdsRegalo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.UdsRegaloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UdsRegalo' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.UdsRegaloColumn) = value
+            End Set
+        End Property
+
+        Public Property Precio() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.PrecioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Precio' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.PrecioColumn) = value
+            End Set
+        End Property
+
+        Public Property Dto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.DtoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.DtoColumn) = value
+            End Set
+        End Property
+
+        Public Property Total() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTDesglose.TotalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total' in table 'DTDesglose' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTDesglose.TotalColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechaNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.FechaColumn)
+        End Function
+
+        Public Sub SetFechaNull()
+            Me(Me.tableDTDesglose.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.CodArticuloColumn)
+        End Function
+
+        Public Sub SetCodArticuloNull()
+            Me(Me.tableDTDesglose.CodArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.AlmacenColumn)
+        End Function
+
+        Public Sub SetAlmacenNull()
+            Me(Me.tableDTDesglose.AlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsESNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.ESColumn)
+        End Function
+
+        Public Sub SetESNull()
+            Me(Me.tableDTDesglose.ESColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTipoSINull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.TipoSIColumn)
+        End Function
+
+        Public Sub SetTipoSINull()
+            Me(Me.tableDTDesglose.TipoSIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNumeroNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.NumeroColumn)
+        End Function
+
+        Public Sub SetNumeroNull()
+            Me(Me.tableDTDesglose.NumeroColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsIndiceCoeficienteNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.IndiceCoeficienteColumn)
+        End Function
+
+        Public Sub SetIndiceCoeficienteNull()
+            Me(Me.tableDTDesglose.IndiceCoeficienteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsTotalesNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.UdsTotalesColumn)
+        End Function
+
+        Public Sub SetUdsTotalesNull()
+            Me(Me.tableDTDesglose.UdsTotalesColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsRegaloNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.UdsRegaloColumn)
+        End Function
+
+        Public Sub SetUdsRegaloNull()
+            Me(Me.tableDTDesglose.UdsRegaloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrecioNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.PrecioColumn)
+        End Function
+
+        Public Sub SetPrecioNull()
+            Me(Me.tableDTDesglose.PrecioColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDtoNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.DtoColumn)
+        End Function
+
+        Public Sub SetDtoNull()
+            Me(Me.tableDTDesglose.DtoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTotalNull() As Boolean
+            Return Me.IsNull(Me.tableDTDesglose.TotalColumn)
+        End Function
+
+        Public Sub SetTotalNull()
+            Me(Me.tableDTDesglose.TotalColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -1118,6 +2323,42 @@ Partial Public Class DsStock
     Partial Public Class DTInventarioDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTInventarioRow)
 
+        Private columnCodArticulo As Global.System.Data.DataColumn
+
+        Private columnSA As Global.System.Data.DataColumn
+
+        Private columnUC As Global.System.Data.DataColumn
+
+        Private columnUV As Global.System.Data.DataColumn
+
+        Private columnUI As Global.System.Data.DataColumn
+
+        Private columnUG As Global.System.Data.DataColumn
+
+        Private columnUTI As Global.System.Data.DataColumn
+
+        Private columnUTO As Global.System.Data.DataColumn
+
+        Private columnURI As Global.System.Data.DataColumn
+
+        Private columnURO As Global.System.Data.DataColumn
+
+        Private columnUFI As Global.System.Data.DataColumn
+
+        Private columnUFO As Global.System.Data.DataColumn
+
+        Private columnPrecio As Global.System.Data.DataColumn
+
+        Private columnPMCAux As Global.System.Data.DataColumn
+
+        Private columnImportePMC As Global.System.Data.DataColumn
+
+        Private columnImportePMC2 As Global.System.Data.DataColumn
+
+        Private columnImporteUPC As Global.System.Data.DataColumn
+
+        Private columnValoracion As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTInventario"
@@ -1141,6 +2382,114 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property SAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSA
+            End Get
+        End Property
+
+        Public ReadOnly Property UCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUC
+            End Get
+        End Property
+
+        Public ReadOnly Property UVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUV
+            End Get
+        End Property
+
+        Public ReadOnly Property UIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUI
+            End Get
+        End Property
+
+        Public ReadOnly Property UGColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUG
+            End Get
+        End Property
+
+        Public ReadOnly Property UTIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUTI
+            End Get
+        End Property
+
+        Public ReadOnly Property UTOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUTO
+            End Get
+        End Property
+
+        Public ReadOnly Property URIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnURI
+            End Get
+        End Property
+
+        Public ReadOnly Property UROColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnURO
+            End Get
+        End Property
+
+        Public ReadOnly Property UFIColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUFI
+            End Get
+        End Property
+
+        Public ReadOnly Property UFOColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUFO
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecio
+            End Get
+        End Property
+
+        Public ReadOnly Property PMCAuxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPMCAux
+            End Get
+        End Property
+
+        Public ReadOnly Property ImportePMCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImportePMC
+            End Get
+        End Property
+
+        Public ReadOnly Property ImportePMC2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImportePMC2
+            End Get
+        End Property
+
+        Public ReadOnly Property ImporteUPCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImporteUPC
+            End Get
+        End Property
+
+        Public ReadOnly Property ValoracionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValoracion
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1167,6 +2516,14 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDTInventarioRow(ByVal CodArticulo As Decimal, ByVal SA As Decimal, ByVal UC As Decimal, ByVal UV As Decimal, ByVal UI As Decimal, ByVal UG As Decimal, ByVal UTI As Decimal, ByVal UTO As Decimal, ByVal URI As Decimal, ByVal URO As Decimal, ByVal UFI As Decimal, ByVal UFO As Decimal, ByVal Precio As Decimal, ByVal PMCAux As Decimal, ByVal ImportePMC As Decimal, ByVal ImportePMC2 As Decimal, ByVal ImporteUPC As Decimal, ByVal Valoracion As Decimal) As DTInventarioRow
+            Dim rowDTInventarioRow As DTInventarioRow = CType(Me.NewRow,DTInventarioRow)
+            Dim columnValuesArray() As Object = New Object() {CodArticulo, SA, UC, UV, UI, UG, UTI, UTO, URI, URO, UFI, UFO, Precio, PMCAux, ImportePMC, ImportePMC2, ImporteUPC, Valoracion}
+            rowDTInventarioRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTInventarioRow)
+            Return rowDTInventarioRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DTInventarioDataTable = CType(MyBase.Clone,DTInventarioDataTable)
             cln.InitVars
@@ -1178,9 +2535,63 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodArticulo = MyBase.Columns("CodArticulo")
+            Me.columnSA = MyBase.Columns("SA")
+            Me.columnUC = MyBase.Columns("UC")
+            Me.columnUV = MyBase.Columns("UV")
+            Me.columnUI = MyBase.Columns("UI")
+            Me.columnUG = MyBase.Columns("UG")
+            Me.columnUTI = MyBase.Columns("UTI")
+            Me.columnUTO = MyBase.Columns("UTO")
+            Me.columnURI = MyBase.Columns("URI")
+            Me.columnURO = MyBase.Columns("URO")
+            Me.columnUFI = MyBase.Columns("UFI")
+            Me.columnUFO = MyBase.Columns("UFO")
+            Me.columnPrecio = MyBase.Columns("Precio")
+            Me.columnPMCAux = MyBase.Columns("PMCAux")
+            Me.columnImportePMC = MyBase.Columns("ImportePMC")
+            Me.columnImportePMC2 = MyBase.Columns("ImportePMC2")
+            Me.columnImporteUPC = MyBase.Columns("ImporteUPC")
+            Me.columnValoracion = MyBase.Columns("Valoracion")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodArticulo = New Global.System.Data.DataColumn("CodArticulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodArticulo)
+            Me.columnSA = New Global.System.Data.DataColumn("SA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSA)
+            Me.columnUC = New Global.System.Data.DataColumn("UC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUC)
+            Me.columnUV = New Global.System.Data.DataColumn("UV", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUV)
+            Me.columnUI = New Global.System.Data.DataColumn("UI", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUI)
+            Me.columnUG = New Global.System.Data.DataColumn("UG", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUG)
+            Me.columnUTI = New Global.System.Data.DataColumn("UTI", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUTI)
+            Me.columnUTO = New Global.System.Data.DataColumn("UTO", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUTO)
+            Me.columnURI = New Global.System.Data.DataColumn("URI", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnURI)
+            Me.columnURO = New Global.System.Data.DataColumn("URO", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnURO)
+            Me.columnUFI = New Global.System.Data.DataColumn("UFI", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUFI)
+            Me.columnUFO = New Global.System.Data.DataColumn("UFO", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUFO)
+            Me.columnPrecio = New Global.System.Data.DataColumn("Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecio)
+            Me.columnPMCAux = New Global.System.Data.DataColumn("PMCAux", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPMCAux)
+            Me.columnImportePMC = New Global.System.Data.DataColumn("ImportePMC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImportePMC)
+            Me.columnImportePMC2 = New Global.System.Data.DataColumn("ImportePMC2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImportePMC2)
+            Me.columnImporteUPC = New Global.System.Data.DataColumn("ImporteUPC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImporteUPC)
+            Me.columnValoracion = New Global.System.Data.DataColumn("Valoracion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValoracion)
         End Sub
 
         Public Function NewDTInventarioRow() As DTInventarioRow
@@ -1227,6 +2638,383 @@ Partial Public Class DsStock
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDTInventario = CType(Me.Table,DTInventarioDataTable)
+        End Sub
+        Public Property CodArticulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.CodArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodArticulo' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.CodArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property SA() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.SAColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SA' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.SAColumn) = value
+            End Set
+        End Property
+
+        Public Property UC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UC' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UCColumn) = value
+            End Set
+        End Property
+
+        Public Property UV() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UVColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UV' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UVColumn) = value
+            End Set
+        End Property
+
+        Public Property UI() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UIColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UI' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UIColumn) = value
+            End Set
+        End Property
+
+        Public Property UG() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UGColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UG' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UGColumn) = value
+            End Set
+        End Property
+
+        Public Property UTI() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UTIColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UTI' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UTIColumn) = value
+            End Set
+        End Property
+
+        Public Property UTO() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UTOColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UTO' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UTOColumn) = value
+            End Set
+        End Property
+
+        Public Property URI() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.URIColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'URI' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.URIColumn) = value
+            End Set
+        End Property
+
+        Public Property URO() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UROColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'URO' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UROColumn) = value
+            End Set
+        End Property
+
+        Public Property UFI() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UFIColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UFI' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UFIColumn) = value
+            End Set
+        End Property
+
+        Public Property UFO() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.UFOColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UFO' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.UFOColumn) = value
+            End Set
+        End Property
+
+        Public Property Precio() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.PrecioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Precio' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.PrecioColumn) = value
+            End Set
+        End Property
+
+        Public Property PMCAux() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.PMCAuxColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PMCAux' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.PMCAuxColumn) = value
+            End Set
+        End Property
+
+        Public Property ImportePMC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.ImportePMCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImportePMC' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.ImportePMCColumn) = value
+            End Set
+        End Property
+
+        Public Property ImportePMC2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.ImportePMC2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImportePMC2' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.ImportePMC2Column) = value
+            End Set
+        End Property
+
+        Public Property ImporteUPC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.ImporteUPCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImporteUPC' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.ImporteUPCColumn) = value
+            End Set
+        End Property
+
+        Public Property Valoracion() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTInventario.ValoracionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Valoracion' in table 'DTInventario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTInventario.ValoracionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.CodArticuloColumn)
+        End Function
+
+        Public Sub SetCodArticuloNull()
+            Me(Me.tableDTInventario.CodArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSANull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.SAColumn)
+        End Function
+
+        Public Sub SetSANull()
+            Me(Me.tableDTInventario.SAColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUCNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UCColumn)
+        End Function
+
+        Public Sub SetUCNull()
+            Me(Me.tableDTInventario.UCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUVNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UVColumn)
+        End Function
+
+        Public Sub SetUVNull()
+            Me(Me.tableDTInventario.UVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUINull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UIColumn)
+        End Function
+
+        Public Sub SetUINull()
+            Me(Me.tableDTInventario.UIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUGNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UGColumn)
+        End Function
+
+        Public Sub SetUGNull()
+            Me(Me.tableDTInventario.UGColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUTINull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UTIColumn)
+        End Function
+
+        Public Sub SetUTINull()
+            Me(Me.tableDTInventario.UTIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUTONull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UTOColumn)
+        End Function
+
+        Public Sub SetUTONull()
+            Me(Me.tableDTInventario.UTOColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsURINull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.URIColumn)
+        End Function
+
+        Public Sub SetURINull()
+            Me(Me.tableDTInventario.URIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsURONull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UROColumn)
+        End Function
+
+        Public Sub SetURONull()
+            Me(Me.tableDTInventario.UROColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUFINull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UFIColumn)
+        End Function
+
+        Public Sub SetUFINull()
+            Me(Me.tableDTInventario.UFIColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUFONull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.UFOColumn)
+        End Function
+
+        Public Sub SetUFONull()
+            Me(Me.tableDTInventario.UFOColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPrecioNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.PrecioColumn)
+        End Function
+
+        Public Sub SetPrecioNull()
+            Me(Me.tableDTInventario.PrecioColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPMCAuxNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.PMCAuxColumn)
+        End Function
+
+        Public Sub SetPMCAuxNull()
+            Me(Me.tableDTInventario.PMCAuxColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImportePMCNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.ImportePMCColumn)
+        End Function
+
+        Public Sub SetImportePMCNull()
+            Me(Me.tableDTInventario.ImportePMCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImportePMC2Null() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.ImportePMC2Column)
+        End Function
+
+        Public Sub SetImportePMC2Null()
+            Me(Me.tableDTInventario.ImportePMC2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImporteUPCNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.ImporteUPCColumn)
+        End Function
+
+        Public Sub SetImporteUPCNull()
+            Me(Me.tableDTInventario.ImporteUPCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsValoracionNull() As Boolean
+            Return Me.IsNull(Me.tableDTInventario.ValoracionColumn)
+        End Function
+
+        Public Sub SetValoracionNull()
+            Me(Me.tableDTInventario.ValoracionColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -1541,6 +3329,26 @@ Partial Public Class DsStock
     Partial Public Class DTReposDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTReposRow)
 
+        Private columnCodAlmacen As Global.System.Data.DataColumn
+
+        Private columnNomAlmacen As Global.System.Data.DataColumn
+
+        Private columnCodArticulo As Global.System.Data.DataColumn
+
+        Private columnNomArticulo As Global.System.Data.DataColumn
+
+        Private columnStockMinMax As Global.System.Data.DataColumn
+
+        Private columnStockActual As Global.System.Data.DataColumn
+
+        Private columnStockDiferencia As Global.System.Data.DataColumn
+
+        Private columnCodProveedor As Global.System.Data.DataColumn
+
+        Private columnCodFamDepto As Global.System.Data.DataColumn
+
+        Private columnNomFamDepto As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTRepos"
@@ -1564,6 +3372,66 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property NomAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property CodArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property NomArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property StockMinMaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockMinMax
+            End Get
+        End Property
+
+        Public ReadOnly Property StockActualColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockActual
+            End Get
+        End Property
+
+        Public ReadOnly Property StockDiferenciaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDiferencia
+            End Get
+        End Property
+
+        Public ReadOnly Property CodProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property CodFamDeptoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodFamDepto
+            End Get
+        End Property
+
+        Public ReadOnly Property NomFamDeptoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomFamDepto
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1590,6 +3458,14 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDTReposRow(ByVal CodAlmacen As Decimal, ByVal NomAlmacen As String, ByVal CodArticulo As Decimal, ByVal NomArticulo As String, ByVal StockMinMax As Decimal, ByVal StockActual As Decimal, ByVal StockDiferencia As Decimal, ByVal CodProveedor As Decimal, ByVal CodFamDepto As Decimal, ByVal NomFamDepto As String) As DTReposRow
+            Dim rowDTReposRow As DTReposRow = CType(Me.NewRow,DTReposRow)
+            Dim columnValuesArray() As Object = New Object() {CodAlmacen, NomAlmacen, CodArticulo, NomArticulo, StockMinMax, StockActual, StockDiferencia, CodProveedor, CodFamDepto, NomFamDepto}
+            rowDTReposRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTReposRow)
+            Return rowDTReposRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DTReposDataTable = CType(MyBase.Clone,DTReposDataTable)
             cln.InitVars
@@ -1601,9 +3477,39 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodAlmacen = MyBase.Columns("CodAlmacen")
+            Me.columnNomAlmacen = MyBase.Columns("NomAlmacen")
+            Me.columnCodArticulo = MyBase.Columns("CodArticulo")
+            Me.columnNomArticulo = MyBase.Columns("NomArticulo")
+            Me.columnStockMinMax = MyBase.Columns("StockMinMax")
+            Me.columnStockActual = MyBase.Columns("StockActual")
+            Me.columnStockDiferencia = MyBase.Columns("StockDiferencia")
+            Me.columnCodProveedor = MyBase.Columns("CodProveedor")
+            Me.columnCodFamDepto = MyBase.Columns("CodFamDepto")
+            Me.columnNomFamDepto = MyBase.Columns("NomFamDepto")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodAlmacen = New Global.System.Data.DataColumn("CodAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodAlmacen)
+            Me.columnNomAlmacen = New Global.System.Data.DataColumn("NomAlmacen", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomAlmacen)
+            Me.columnCodArticulo = New Global.System.Data.DataColumn("CodArticulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodArticulo)
+            Me.columnNomArticulo = New Global.System.Data.DataColumn("NomArticulo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomArticulo)
+            Me.columnStockMinMax = New Global.System.Data.DataColumn("StockMinMax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockMinMax)
+            Me.columnStockActual = New Global.System.Data.DataColumn("StockActual", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockActual)
+            Me.columnStockDiferencia = New Global.System.Data.DataColumn("StockDiferencia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockDiferencia)
+            Me.columnCodProveedor = New Global.System.Data.DataColumn("CodProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodProveedor)
+            Me.columnCodFamDepto = New Global.System.Data.DataColumn("CodFamDepto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodFamDepto)
+            Me.columnNomFamDepto = New Global.System.Data.DataColumn("NomFamDepto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomFamDepto)
         End Sub
 
         Public Function NewDTReposRow() As DTReposRow
@@ -1650,6 +3556,215 @@ Partial Public Class DsStock
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDTRepos = CType(Me.Table,DTReposDataTable)
+        End Sub
+        Public Property CodAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.CodAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodAlmacen' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.CodAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property NomAlmacen() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.NomAlmacenColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomAlmacen' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.NomAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property CodArticulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.CodArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodArticulo' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.CodArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property NomArticulo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.NomArticuloColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomArticulo' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.NomArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property StockMinMax() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.StockMinMaxColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockMinMax' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.StockMinMaxColumn) = value
+            End Set
+        End Property
+
+        Public Property StockActual() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.StockActualColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockActual' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.StockActualColumn) = value
+            End Set
+        End Property
+
+        Public Property StockDiferencia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.StockDiferenciaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockDiferencia' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.StockDiferenciaColumn) = value
+            End Set
+        End Property
+
+        Public Property CodProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.CodProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodProveedor' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.CodProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property CodFamDepto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.CodFamDeptoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodFamDepto' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.CodFamDeptoColumn) = value
+            End Set
+        End Property
+
+        Public Property NomFamDepto() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRepos.NomFamDeptoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomFamDepto' in table 'DTRepos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRepos.NomFamDeptoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.CodAlmacenColumn)
+        End Function
+
+        Public Sub SetCodAlmacenNull()
+            Me(Me.tableDTRepos.CodAlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.NomAlmacenColumn)
+        End Function
+
+        Public Sub SetNomAlmacenNull()
+            Me(Me.tableDTRepos.NomAlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.CodArticuloColumn)
+        End Function
+
+        Public Sub SetCodArticuloNull()
+            Me(Me.tableDTRepos.CodArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.NomArticuloColumn)
+        End Function
+
+        Public Sub SetNomArticuloNull()
+            Me(Me.tableDTRepos.NomArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStockMinMaxNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.StockMinMaxColumn)
+        End Function
+
+        Public Sub SetStockMinMaxNull()
+            Me(Me.tableDTRepos.StockMinMaxColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStockActualNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.StockActualColumn)
+        End Function
+
+        Public Sub SetStockActualNull()
+            Me(Me.tableDTRepos.StockActualColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStockDiferenciaNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.StockDiferenciaColumn)
+        End Function
+
+        Public Sub SetStockDiferenciaNull()
+            Me(Me.tableDTRepos.StockDiferenciaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodProveedorNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.CodProveedorColumn)
+        End Function
+
+        Public Sub SetCodProveedorNull()
+            Me(Me.tableDTRepos.CodProveedorColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodFamDeptoNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.CodFamDeptoColumn)
+        End Function
+
+        Public Sub SetCodFamDeptoNull()
+            Me(Me.tableDTRepos.CodFamDeptoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomFamDeptoNull() As Boolean
+            Return Me.IsNull(Me.tableDTRepos.NomFamDeptoColumn)
+        End Function
+
+        Public Sub SetNomFamDeptoNull()
+            Me(Me.tableDTRepos.NomFamDeptoColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -1823,6 +3938,26 @@ Partial Public Class DsStock
     Partial Public Class DTCompraVentaDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTCompraVentaRow)
 
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnNombre As Global.System.Data.DataColumn
+
+        Private columnCodFamilia As Global.System.Data.DataColumn
+
+        Private columnNomFamilia As Global.System.Data.DataColumn
+
+        Private columnCodSubfamilia As Global.System.Data.DataColumn
+
+        Private columnNomSubfamilia As Global.System.Data.DataColumn
+
+        Private columnUdsCompra As Global.System.Data.DataColumn
+
+        Private columnImpCompra As Global.System.Data.DataColumn
+
+        Private columnUdsVenta As Global.System.Data.DataColumn
+
+        Private columnImpVenta As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTCompraVenta"
@@ -1846,6 +3981,66 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property NombreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre
+            End Get
+        End Property
+
+        Public ReadOnly Property CodFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property NomFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property CodSubfamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodSubfamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property NomSubfamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomSubfamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsCompraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUdsCompra
+            End Get
+        End Property
+
+        Public ReadOnly Property ImpCompraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImpCompra
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsVentaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUdsVenta
+            End Get
+        End Property
+
+        Public ReadOnly Property ImpVentaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImpVenta
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1872,6 +4067,18 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDTCompraVentaRow(ByVal Codigo As Decimal, ByVal Nombre As String, ByVal CodFamilia As Decimal, ByVal NomFamilia As String, ByVal CodSubfamilia As Decimal, ByVal NomSubfamilia As String, ByVal UdsCompra As Decimal, ByVal ImpCompra As Decimal, ByVal UdsVenta As Decimal, ByVal ImpVenta As Decimal) As DTCompraVentaRow
+            Dim rowDTCompraVentaRow As DTCompraVentaRow = CType(Me.NewRow,DTCompraVentaRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Nombre, CodFamilia, NomFamilia, CodSubfamilia, NomSubfamilia, UdsCompra, ImpCompra, UdsVenta, ImpVenta}
+            rowDTCompraVentaRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTCompraVentaRow)
+            Return rowDTCompraVentaRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As DTCompraVentaRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),DTCompraVentaRow)
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DTCompraVentaDataTable = CType(MyBase.Clone,DTCompraVentaDataTable)
             cln.InitVars
@@ -1883,9 +4090,41 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnNombre = MyBase.Columns("Nombre")
+            Me.columnCodFamilia = MyBase.Columns("CodFamilia")
+            Me.columnNomFamilia = MyBase.Columns("NomFamilia")
+            Me.columnCodSubfamilia = MyBase.Columns("CodSubfamilia")
+            Me.columnNomSubfamilia = MyBase.Columns("NomSubfamilia")
+            Me.columnUdsCompra = MyBase.Columns("UdsCompra")
+            Me.columnImpCompra = MyBase.Columns("ImpCompra")
+            Me.columnUdsVenta = MyBase.Columns("UdsVenta")
+            Me.columnImpVenta = MyBase.Columns("ImpVenta")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnNombre = New Global.System.Data.DataColumn("Nombre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre)
+            Me.columnCodFamilia = New Global.System.Data.DataColumn("CodFamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodFamilia)
+            Me.columnNomFamilia = New Global.System.Data.DataColumn("NomFamilia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomFamilia)
+            Me.columnCodSubfamilia = New Global.System.Data.DataColumn("CodSubfamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodSubfamilia)
+            Me.columnNomSubfamilia = New Global.System.Data.DataColumn("NomSubfamilia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomSubfamilia)
+            Me.columnUdsCompra = New Global.System.Data.DataColumn("UdsCompra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUdsCompra)
+            Me.columnImpCompra = New Global.System.Data.DataColumn("ImpCompra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpCompra)
+            Me.columnUdsVenta = New Global.System.Data.DataColumn("UdsVenta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUdsVenta)
+            Me.columnImpVenta = New Global.System.Data.DataColumn("ImpVenta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpVenta)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("DTCompraVentaKey1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
         End Sub
 
         Public Function NewDTCompraVentaRow() As DTCompraVentaRow
@@ -1932,6 +4171,215 @@ Partial Public Class DsStock
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDTCompraVenta = CType(Me.Table,DTCompraVentaDataTable)
+        End Sub
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Nombre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.NombreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.NombreColumn) = value
+            End Set
+        End Property
+
+        Public Property CodFamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.CodFamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodFamilia' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.CodFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property NomFamilia() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.NomFamiliaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomFamilia' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.NomFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property CodSubfamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.CodSubfamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodSubfamilia' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.CodSubfamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property NomSubfamilia() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.NomSubfamiliaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomSubfamilia' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.NomSubfamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property UdsCompra() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.UdsCompraColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UdsCompra' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.UdsCompraColumn) = value
+            End Set
+        End Property
+
+        Public Property ImpCompra() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.ImpCompraColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImpCompra' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.ImpCompraColumn) = value
+            End Set
+        End Property
+
+        Public Property UdsVenta() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.UdsVentaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UdsVenta' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.UdsVentaColumn) = value
+            End Set
+        End Property
+
+        Public Property ImpVenta() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCompraVenta.ImpVentaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImpVenta' in table 'DTCompraVenta' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCompraVenta.ImpVentaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableDTCompraVenta.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNombreNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.NombreColumn)
+        End Function
+
+        Public Sub SetNombreNull()
+            Me(Me.tableDTCompraVenta.NombreColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodFamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.CodFamiliaColumn)
+        End Function
+
+        Public Sub SetCodFamiliaNull()
+            Me(Me.tableDTCompraVenta.CodFamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomFamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.NomFamiliaColumn)
+        End Function
+
+        Public Sub SetNomFamiliaNull()
+            Me(Me.tableDTCompraVenta.NomFamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodSubfamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.CodSubfamiliaColumn)
+        End Function
+
+        Public Sub SetCodSubfamiliaNull()
+            Me(Me.tableDTCompraVenta.CodSubfamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomSubfamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.NomSubfamiliaColumn)
+        End Function
+
+        Public Sub SetNomSubfamiliaNull()
+            Me(Me.tableDTCompraVenta.NomSubfamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsCompraNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.UdsCompraColumn)
+        End Function
+
+        Public Sub SetUdsCompraNull()
+            Me(Me.tableDTCompraVenta.UdsCompraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImpCompraNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.ImpCompraColumn)
+        End Function
+
+        Public Sub SetImpCompraNull()
+            Me(Me.tableDTCompraVenta.ImpCompraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsVentaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.UdsVentaColumn)
+        End Function
+
+        Public Sub SetUdsVentaNull()
+            Me(Me.tableDTCompraVenta.UdsVentaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImpVentaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCompraVenta.ImpVentaColumn)
+        End Function
+
+        Public Sub SetImpVentaNull()
+            Me(Me.tableDTCompraVenta.ImpVentaColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -2528,6 +4976,34 @@ Partial Public Class DsStock
     Partial Public Class DTBeneficiosDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTBeneficiosRow)
 
+        Private columnCodArt As Global.System.Data.DataColumn
+
+        Private columnTipoNum As Global.System.Data.DataColumn
+
+        Private columnTipoAlfa As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnSelector As Global.System.Data.DataColumn
+
+        Private columnNombreSelector As Global.System.Data.DataColumn
+
+        Private columnUds As Global.System.Data.DataColumn
+
+        Private columnImpVenta As Global.System.Data.DataColumn
+
+        Private columnCosteUPC As Global.System.Data.DataColumn
+
+        Private columnCostePMC As Global.System.Data.DataColumn
+
+        Private columnBeneficioUPC As Global.System.Data.DataColumn
+
+        Private columnBeneficioPMC As Global.System.Data.DataColumn
+
+        Private columnPorBeneUPC As Global.System.Data.DataColumn
+
+        Private columnPorBenePMC As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTBeneficios"
@@ -2551,6 +5027,90 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodArtColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodArt
+            End Get
+        End Property
+
+        Public ReadOnly Property TipoNumColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipoNum
+            End Get
+        End Property
+
+        Public ReadOnly Property TipoAlfaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipoAlfa
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property SelectorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSelector
+            End Get
+        End Property
+
+        Public ReadOnly Property NombreSelectorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombreSelector
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUds
+            End Get
+        End Property
+
+        Public ReadOnly Property ImpVentaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImpVenta
+            End Get
+        End Property
+
+        Public ReadOnly Property CosteUPCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCosteUPC
+            End Get
+        End Property
+
+        Public ReadOnly Property CostePMCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCostePMC
+            End Get
+        End Property
+
+        Public ReadOnly Property BeneficioUPCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeneficioUPC
+            End Get
+        End Property
+
+        Public ReadOnly Property BeneficioPMCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnBeneficioPMC
+            End Get
+        End Property
+
+        Public ReadOnly Property PorBeneUPCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPorBeneUPC
+            End Get
+        End Property
+
+        Public ReadOnly Property PorBenePMCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPorBenePMC
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2577,6 +5137,18 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDTBeneficiosRow(ByVal CodArt As Decimal, ByVal TipoNum As Decimal, ByVal TipoAlfa As String, ByVal Descripcion As String, ByVal Selector As Decimal, ByVal NombreSelector As String, ByVal Uds As Decimal, ByVal ImpVenta As Decimal, ByVal CosteUPC As Decimal, ByVal CostePMC As Decimal, ByVal BeneficioUPC As Decimal, ByVal BeneficioPMC As Decimal, ByVal PorBeneUPC As Decimal, ByVal PorBenePMC As Decimal) As DTBeneficiosRow
+            Dim rowDTBeneficiosRow As DTBeneficiosRow = CType(Me.NewRow,DTBeneficiosRow)
+            Dim columnValuesArray() As Object = New Object() {CodArt, TipoNum, TipoAlfa, Descripcion, Selector, NombreSelector, Uds, ImpVenta, CosteUPC, CostePMC, BeneficioUPC, BeneficioPMC, PorBeneUPC, PorBenePMC}
+            rowDTBeneficiosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTBeneficiosRow)
+            Return rowDTBeneficiosRow
+        End Function
+
+        Public Function FindByCodArtTipoNum(ByVal CodArt As Decimal, ByVal TipoNum As Decimal) As DTBeneficiosRow
+            Return CType(Me.Rows.Find(New Object() {CodArt, TipoNum}),DTBeneficiosRow)
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DTBeneficiosDataTable = CType(MyBase.Clone,DTBeneficiosDataTable)
             cln.InitVars
@@ -2588,9 +5160,54 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodArt = MyBase.Columns("CodArt")
+            Me.columnTipoNum = MyBase.Columns("TipoNum")
+            Me.columnTipoAlfa = MyBase.Columns("TipoAlfa")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnSelector = MyBase.Columns("Selector")
+            Me.columnNombreSelector = MyBase.Columns("NombreSelector")
+            Me.columnUds = MyBase.Columns("Uds")
+            Me.columnImpVenta = MyBase.Columns("ImpVenta")
+            Me.columnCosteUPC = MyBase.Columns("CosteUPC")
+            Me.columnCostePMC = MyBase.Columns("CostePMC")
+            Me.columnBeneficioUPC = MyBase.Columns("BeneficioUPC")
+            Me.columnBeneficioPMC = MyBase.Columns("BeneficioPMC")
+            Me.columnPorBeneUPC = MyBase.Columns("PorBeneUPC")
+            Me.columnPorBenePMC = MyBase.Columns("PorBenePMC")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodArt = New Global.System.Data.DataColumn("CodArt", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodArt)
+            Me.columnTipoNum = New Global.System.Data.DataColumn("TipoNum", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoNum)
+            Me.columnTipoAlfa = New Global.System.Data.DataColumn("TipoAlfa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipoAlfa)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnSelector = New Global.System.Data.DataColumn("Selector", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSelector)
+            Me.columnNombreSelector = New Global.System.Data.DataColumn("NombreSelector", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombreSelector)
+            Me.columnUds = New Global.System.Data.DataColumn("Uds", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUds)
+            Me.columnImpVenta = New Global.System.Data.DataColumn("ImpVenta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpVenta)
+            Me.columnCosteUPC = New Global.System.Data.DataColumn("CosteUPC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCosteUPC)
+            Me.columnCostePMC = New Global.System.Data.DataColumn("CostePMC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCostePMC)
+            Me.columnBeneficioUPC = New Global.System.Data.DataColumn("BeneficioUPC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBeneficioUPC)
+            Me.columnBeneficioPMC = New Global.System.Data.DataColumn("BeneficioPMC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnBeneficioPMC)
+            Me.columnPorBeneUPC = New Global.System.Data.DataColumn("PorBeneUPC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPorBeneUPC)
+            Me.columnPorBenePMC = New Global.System.Data.DataColumn("PorBenePMC", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPorBenePMC)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("DTBeneficiosKey1", New Global.System.Data.DataColumn() {Me.columnCodArt, Me.columnTipoNum}, true))
+            Me.columnCodArt.AllowDBNull = false
+            Me.columnTipoNum.AllowDBNull = false
         End Sub
 
         Public Function NewDTBeneficiosRow() As DTBeneficiosRow
@@ -2637,6 +5254,299 @@ Partial Public Class DsStock
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDTBeneficios = CType(Me.Table,DTBeneficiosDataTable)
+        End Sub
+        Public Property CodArt() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.CodArtColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodArt' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.CodArtColumn) = value
+            End Set
+        End Property
+
+        Public Property TipoNum() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.TipoNumColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoNum' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.TipoNumColumn) = value
+            End Set
+        End Property
+
+        Public Property TipoAlfa() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.TipoAlfaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TipoAlfa' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.TipoAlfaColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Selector() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.SelectorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Selector' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.SelectorColumn) = value
+            End Set
+        End Property
+
+        Public Property NombreSelector() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.NombreSelectorColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NombreSelector' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.NombreSelectorColumn) = value
+            End Set
+        End Property
+
+        Public Property Uds() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.UdsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.UdsColumn) = value
+            End Set
+        End Property
+
+        Public Property ImpVenta() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.ImpVentaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImpVenta' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.ImpVentaColumn) = value
+            End Set
+        End Property
+
+        Public Property CosteUPC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.CosteUPCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CosteUPC' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.CosteUPCColumn) = value
+            End Set
+        End Property
+
+        Public Property CostePMC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.CostePMCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CostePMC' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.CostePMCColumn) = value
+            End Set
+        End Property
+
+        Public Property BeneficioUPC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.BeneficioUPCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeneficioUPC' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.BeneficioUPCColumn) = value
+            End Set
+        End Property
+
+        Public Property BeneficioPMC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.BeneficioPMCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'BeneficioPMC' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.BeneficioPMCColumn) = value
+            End Set
+        End Property
+
+        Public Property PorBeneUPC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.PorBeneUPCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PorBeneUPC' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.PorBeneUPCColumn) = value
+            End Set
+        End Property
+
+        Public Property PorBenePMC() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTBeneficios.PorBenePMCColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PorBenePMC' in table 'DTBeneficios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTBeneficios.PorBenePMCColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodArtNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.CodArtColumn)
+        End Function
+
+        Public Sub SetCodArtNull()
+            Me(Me.tableDTBeneficios.CodArtColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTipoNumNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.TipoNumColumn)
+        End Function
+
+        Public Sub SetTipoNumNull()
+            Me(Me.tableDTBeneficios.TipoNumColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTipoAlfaNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.TipoAlfaColumn)
+        End Function
+
+        Public Sub SetTipoAlfaNull()
+            Me(Me.tableDTBeneficios.TipoAlfaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableDTBeneficios.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSelectorNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.SelectorColumn)
+        End Function
+
+        Public Sub SetSelectorNull()
+            Me(Me.tableDTBeneficios.SelectorColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNombreSelectorNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.NombreSelectorColumn)
+        End Function
+
+        Public Sub SetNombreSelectorNull()
+            Me(Me.tableDTBeneficios.NombreSelectorColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.UdsColumn)
+        End Function
+
+        Public Sub SetUdsNull()
+            Me(Me.tableDTBeneficios.UdsColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImpVentaNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.ImpVentaColumn)
+        End Function
+
+        Public Sub SetImpVentaNull()
+            Me(Me.tableDTBeneficios.ImpVentaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCosteUPCNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.CosteUPCColumn)
+        End Function
+
+        Public Sub SetCosteUPCNull()
+            Me(Me.tableDTBeneficios.CosteUPCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCostePMCNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.CostePMCColumn)
+        End Function
+
+        Public Sub SetCostePMCNull()
+            Me(Me.tableDTBeneficios.CostePMCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBeneficioUPCNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.BeneficioUPCColumn)
+        End Function
+
+        Public Sub SetBeneficioUPCNull()
+            Me(Me.tableDTBeneficios.BeneficioUPCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsBeneficioPMCNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.BeneficioPMCColumn)
+        End Function
+
+        Public Sub SetBeneficioPMCNull()
+            Me(Me.tableDTBeneficios.BeneficioPMCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPorBeneUPCNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.PorBeneUPCColumn)
+        End Function
+
+        Public Sub SetPorBeneUPCNull()
+            Me(Me.tableDTBeneficios.PorBeneUPCColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPorBenePMCNull() As Boolean
+            Return Me.IsNull(Me.tableDTBeneficios.PorBenePMCColumn)
+        End Function
+
+        Public Sub SetPorBenePMCNull()
+            Me(Me.tableDTBeneficios.PorBenePMCColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -3233,6 +6143,26 @@ Partial Public Class DsStock
     Partial Public Class DTRasterDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTRasterRow)
 
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnCodArticulo As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnTipo As Global.System.Data.DataColumn
+
+        Private columnSerie As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnAlmaE As Global.System.Data.DataColumn
+
+        Private columnAlmaS As Global.System.Data.DataColumn
+
+        Private columnUds As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTRaster"
@@ -3256,6 +6186,66 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property CodArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property TipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo
+            End Get
+        End Property
+
+        Public ReadOnly Property SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSerie
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property AlmaEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmaE
+            End Get
+        End Property
+
+        Public ReadOnly Property AlmaSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmaS
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUds
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -3282,6 +6272,14 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDTRasterRow(ByVal Codigo As Decimal, ByVal CodArticulo As Decimal, ByVal Descripcion As String, ByVal Fecha As Date, ByVal Tipo As Decimal, ByVal Serie As String, ByVal Linea As Decimal, ByVal AlmaE As Decimal, ByVal AlmaS As Decimal, ByVal Uds As Decimal) As DTRasterRow
+            Dim rowDTRasterRow As DTRasterRow = CType(Me.NewRow,DTRasterRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, CodArticulo, Descripcion, Fecha, Tipo, Serie, Linea, AlmaE, AlmaS, Uds}
+            rowDTRasterRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTRasterRow)
+            Return rowDTRasterRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DTRasterDataTable = CType(MyBase.Clone,DTRasterDataTable)
             cln.InitVars
@@ -3293,9 +6291,39 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnCodArticulo = MyBase.Columns("CodArticulo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnTipo = MyBase.Columns("Tipo")
+            Me.columnSerie = MyBase.Columns("Serie")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnAlmaE = MyBase.Columns("AlmaE")
+            Me.columnAlmaS = MyBase.Columns("AlmaS")
+            Me.columnUds = MyBase.Columns("Uds")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnCodArticulo = New Global.System.Data.DataColumn("CodArticulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodArticulo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo)
+            Me.columnSerie = New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSerie)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnAlmaE = New Global.System.Data.DataColumn("AlmaE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmaE)
+            Me.columnAlmaS = New Global.System.Data.DataColumn("AlmaS", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmaS)
+            Me.columnUds = New Global.System.Data.DataColumn("Uds", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUds)
         End Sub
 
         Public Function NewDTRasterRow() As DTRasterRow
@@ -3342,6 +6370,215 @@ Partial Public Class DsStock
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDTRaster = CType(Me.Table,DTRasterDataTable)
+        End Sub
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property CodArticulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.CodArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodArticulo' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.CodArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Property Tipo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.TipoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.TipoColumn) = value
+            End Set
+        End Property
+
+        Public Property Serie() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Serie' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.SerieColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property AlmaE() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.AlmaEColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlmaE' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.AlmaEColumn) = value
+            End Set
+        End Property
+
+        Public Property AlmaS() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.AlmaSColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlmaS' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.AlmaSColumn) = value
+            End Set
+        End Property
+
+        Public Property Uds() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTRaster.UdsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds' in table 'DTRaster' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTRaster.UdsColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableDTRaster.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.CodArticuloColumn)
+        End Function
+
+        Public Sub SetCodArticuloNull()
+            Me(Me.tableDTRaster.CodArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableDTRaster.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFechaNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.FechaColumn)
+        End Function
+
+        Public Sub SetFechaNull()
+            Me(Me.tableDTRaster.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTipoNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.TipoColumn)
+        End Function
+
+        Public Sub SetTipoNull()
+            Me(Me.tableDTRaster.TipoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSerieNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.SerieColumn)
+        End Function
+
+        Public Sub SetSerieNull()
+            Me(Me.tableDTRaster.SerieColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableDTRaster.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAlmaENull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.AlmaEColumn)
+        End Function
+
+        Public Sub SetAlmaENull()
+            Me(Me.tableDTRaster.AlmaEColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAlmaSNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.AlmaSColumn)
+        End Function
+
+        Public Sub SetAlmaSNull()
+            Me(Me.tableDTRaster.AlmaSColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsNull() As Boolean
+            Return Me.IsNull(Me.tableDTRaster.UdsColumn)
+        End Function
+
+        Public Sub SetUdsNull()
+            Me(Me.tableDTRaster.UdsColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -5961,6 +9198,28 @@ Partial Public Class DsStock
     Partial Public Class DTCVDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTCVRow)
 
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnNombre As Global.System.Data.DataColumn
+
+        Private columnCodFamilia As Global.System.Data.DataColumn
+
+        Private columnNomFamilia As Global.System.Data.DataColumn
+
+        Private columnCodSubfamilia As Global.System.Data.DataColumn
+
+        Private columnNomSubfamilia As Global.System.Data.DataColumn
+
+        Private columnUdsCompra As Global.System.Data.DataColumn
+
+        Private columnImpCompra As Global.System.Data.DataColumn
+
+        Private columnUdsVenta As Global.System.Data.DataColumn
+
+        Private columnImpVenta As Global.System.Data.DataColumn
+
+        Private columnSA As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTCV"
@@ -5984,6 +9243,72 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property NombreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre
+            End Get
+        End Property
+
+        Public ReadOnly Property CodFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property NomFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property CodSubfamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodSubfamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property NomSubfamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomSubfamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsCompraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUdsCompra
+            End Get
+        End Property
+
+        Public ReadOnly Property ImpCompraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImpCompra
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsVentaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUdsVenta
+            End Get
+        End Property
+
+        Public ReadOnly Property ImpVentaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImpVenta
+            End Get
+        End Property
+
+        Public ReadOnly Property SAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSA
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -6010,6 +9335,18 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDTCVRow(ByVal Codigo As Decimal, ByVal Nombre As String, ByVal CodFamilia As Decimal, ByVal NomFamilia As String, ByVal CodSubfamilia As Decimal, ByVal NomSubfamilia As String, ByVal UdsCompra As Decimal, ByVal ImpCompra As Decimal, ByVal UdsVenta As Decimal, ByVal ImpVenta As Decimal, ByVal SA As Decimal) As DTCVRow
+            Dim rowDTCVRow As DTCVRow = CType(Me.NewRow,DTCVRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Nombre, CodFamilia, NomFamilia, CodSubfamilia, NomSubfamilia, UdsCompra, ImpCompra, UdsVenta, ImpVenta, SA}
+            rowDTCVRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTCVRow)
+            Return rowDTCVRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As DTCVRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),DTCVRow)
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DTCVDataTable = CType(MyBase.Clone,DTCVDataTable)
             cln.InitVars
@@ -6021,9 +9358,44 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnNombre = MyBase.Columns("Nombre")
+            Me.columnCodFamilia = MyBase.Columns("CodFamilia")
+            Me.columnNomFamilia = MyBase.Columns("NomFamilia")
+            Me.columnCodSubfamilia = MyBase.Columns("CodSubfamilia")
+            Me.columnNomSubfamilia = MyBase.Columns("NomSubfamilia")
+            Me.columnUdsCompra = MyBase.Columns("UdsCompra")
+            Me.columnImpCompra = MyBase.Columns("ImpCompra")
+            Me.columnUdsVenta = MyBase.Columns("UdsVenta")
+            Me.columnImpVenta = MyBase.Columns("ImpVenta")
+            Me.columnSA = MyBase.Columns("SA")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnNombre = New Global.System.Data.DataColumn("Nombre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre)
+            Me.columnCodFamilia = New Global.System.Data.DataColumn("CodFamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodFamilia)
+            Me.columnNomFamilia = New Global.System.Data.DataColumn("NomFamilia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomFamilia)
+            Me.columnCodSubfamilia = New Global.System.Data.DataColumn("CodSubfamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodSubfamilia)
+            Me.columnNomSubfamilia = New Global.System.Data.DataColumn("NomSubfamilia", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomSubfamilia)
+            Me.columnUdsCompra = New Global.System.Data.DataColumn("UdsCompra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUdsCompra)
+            Me.columnImpCompra = New Global.System.Data.DataColumn("ImpCompra", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpCompra)
+            Me.columnUdsVenta = New Global.System.Data.DataColumn("UdsVenta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUdsVenta)
+            Me.columnImpVenta = New Global.System.Data.DataColumn("ImpVenta", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpVenta)
+            Me.columnSA = New Global.System.Data.DataColumn("SA", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSA)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("DTCVKey1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
         End Sub
 
         Public Function NewDTCVRow() As DTCVRow
@@ -6070,6 +9442,236 @@ Partial Public Class DsStock
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDTCV = CType(Me.Table,DTCVDataTable)
+        End Sub
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Nombre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.NombreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.NombreColumn) = value
+            End Set
+        End Property
+
+        Public Property CodFamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.CodFamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodFamilia' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.CodFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property NomFamilia() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.NomFamiliaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomFamilia' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.NomFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property CodSubfamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.CodSubfamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodSubfamilia' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.CodSubfamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property NomSubfamilia() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.NomSubfamiliaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomSubfamilia' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.NomSubfamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property UdsCompra() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.UdsCompraColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UdsCompra' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.UdsCompraColumn) = value
+            End Set
+        End Property
+
+        Public Property ImpCompra() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.ImpCompraColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImpCompra' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.ImpCompraColumn) = value
+            End Set
+        End Property
+
+        Public Property UdsVenta() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.UdsVentaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'UdsVenta' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.UdsVentaColumn) = value
+            End Set
+        End Property
+
+        Public Property ImpVenta() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.ImpVentaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImpVenta' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.ImpVentaColumn) = value
+            End Set
+        End Property
+
+        Public Property SA() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTCV.SAColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SA' in table 'DTCV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTCV.SAColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableDTCV.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNombreNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.NombreColumn)
+        End Function
+
+        Public Sub SetNombreNull()
+            Me(Me.tableDTCV.NombreColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodFamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.CodFamiliaColumn)
+        End Function
+
+        Public Sub SetCodFamiliaNull()
+            Me(Me.tableDTCV.CodFamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomFamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.NomFamiliaColumn)
+        End Function
+
+        Public Sub SetNomFamiliaNull()
+            Me(Me.tableDTCV.NomFamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodSubfamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.CodSubfamiliaColumn)
+        End Function
+
+        Public Sub SetCodSubfamiliaNull()
+            Me(Me.tableDTCV.CodSubfamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomSubfamiliaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.NomSubfamiliaColumn)
+        End Function
+
+        Public Sub SetNomSubfamiliaNull()
+            Me(Me.tableDTCV.NomSubfamiliaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsCompraNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.UdsCompraColumn)
+        End Function
+
+        Public Sub SetUdsCompraNull()
+            Me(Me.tableDTCV.UdsCompraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImpCompraNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.ImpCompraColumn)
+        End Function
+
+        Public Sub SetImpCompraNull()
+            Me(Me.tableDTCV.ImpCompraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsUdsVentaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.UdsVentaColumn)
+        End Function
+
+        Public Sub SetUdsVentaNull()
+            Me(Me.tableDTCV.UdsVentaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImpVentaNull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.ImpVentaColumn)
+        End Function
+
+        Public Sub SetImpVentaNull()
+            Me(Me.tableDTCV.ImpVentaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsSANull() As Boolean
+            Return Me.IsNull(Me.tableDTCV.SAColumn)
+        End Function
+
+        Public Sub SetSANull()
+            Me(Me.tableDTCV.SAColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
@@ -6384,6 +9986,40 @@ Partial Public Class DsStock
     Partial Public Class DtReposicionTyCDataTable
         Inherits Global.System.Data.TypedTableBase(Of DtReposicionTyCRow)
 
+        Private columnCodAlmacen As Global.System.Data.DataColumn
+
+        Private columnNomAlmacen As Global.System.Data.DataColumn
+
+        Private columnCodArticulo As Global.System.Data.DataColumn
+
+        Private columnNomArticulo As Global.System.Data.DataColumn
+
+        Private columnD1 As Global.System.Data.DataColumn
+
+        Private columnD2 As Global.System.Data.DataColumn
+
+        Private columnD3 As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnCodBarras As Global.System.Data.DataColumn
+
+        Private columnExpr2 As Global.System.Data.DataColumn
+
+        Private columnStockMinMax As Global.System.Data.DataColumn
+
+        Private columnStockActual As Global.System.Data.DataColumn
+
+        Private columnStockDiferencia As Global.System.Data.DataColumn
+
+        Private columnCodProveedor As Global.System.Data.DataColumn
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnCodFamDepto As Global.System.Data.DataColumn
+
+        Private columnNomFamDepto As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DtReposicionTyC"
@@ -6407,6 +10043,108 @@ Partial Public Class DsStock
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property NomAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property CodArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property NomArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property D1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD1
+            End Get
+        End Property
+
+        Public ReadOnly Property D2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD2
+            End Get
+        End Property
+
+        Public ReadOnly Property D3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD3
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property CodBarrasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodBarras
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr2
+            End Get
+        End Property
+
+        Public ReadOnly Property StockMinMaxColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockMinMax
+            End Get
+        End Property
+
+        Public ReadOnly Property StockActualColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockActual
+            End Get
+        End Property
+
+        Public ReadOnly Property StockDiferenciaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStockDiferencia
+            End Get
+        End Property
+
+        Public ReadOnly Property CodProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property CodFamDeptoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodFamDepto
+            End Get
+        End Property
+
+        Public ReadOnly Property NomFamDeptoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomFamDepto
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -6433,6 +10171,14 @@ Partial Public Class DsStock
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDtReposicionTyCRow(ByVal CodAlmacen As Decimal, ByVal NomAlmacen As String, ByVal CodArticulo As Decimal, ByVal NomArticulo As String, ByVal D1 As Decimal, ByVal D2 As Decimal, ByVal D3 As Decimal, ByVal Descripcion As String, ByVal CodBarras As String, ByVal Expr2 As String, ByVal StockMinMax As Decimal, ByVal StockActual As Decimal, ByVal StockDiferencia As Decimal, ByVal CodProveedor As Decimal, ByVal Codigo As String, ByVal CodFamDepto As Decimal, ByVal NomFamDepto As String) As DtReposicionTyCRow
+            Dim rowDtReposicionTyCRow As DtReposicionTyCRow = CType(Me.NewRow,DtReposicionTyCRow)
+            Dim columnValuesArray() As Object = New Object() {CodAlmacen, NomAlmacen, CodArticulo, NomArticulo, D1, D2, D3, Descripcion, CodBarras, Expr2, StockMinMax, StockActual, StockDiferencia, CodProveedor, Codigo, CodFamDepto, NomFamDepto}
+            rowDtReposicionTyCRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDtReposicionTyCRow)
+            Return rowDtReposicionTyCRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DtReposicionTyCDataTable = CType(MyBase.Clone,DtReposicionTyCDataTable)
             cln.InitVars
@@ -6444,9 +10190,60 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodAlmacen = MyBase.Columns("CodAlmacen")
+            Me.columnNomAlmacen = MyBase.Columns("NomAlmacen")
+            Me.columnCodArticulo = MyBase.Columns("CodArticulo")
+            Me.columnNomArticulo = MyBase.Columns("NomArticulo")
+            Me.columnD1 = MyBase.Columns("D1")
+            Me.columnD2 = MyBase.Columns("D2")
+            Me.columnD3 = MyBase.Columns("D3")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnCodBarras = MyBase.Columns("CodBarras")
+            Me.columnExpr2 = MyBase.Columns("Expr2")
+            Me.columnStockMinMax = MyBase.Columns("StockMinMax")
+            Me.columnStockActual = MyBase.Columns("StockActual")
+            Me.columnStockDiferencia = MyBase.Columns("StockDiferencia")
+            Me.columnCodProveedor = MyBase.Columns("CodProveedor")
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnCodFamDepto = MyBase.Columns("CodFamDepto")
+            Me.columnNomFamDepto = MyBase.Columns("NomFamDepto")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodAlmacen = New Global.System.Data.DataColumn("CodAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodAlmacen)
+            Me.columnNomAlmacen = New Global.System.Data.DataColumn("NomAlmacen", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomAlmacen)
+            Me.columnCodArticulo = New Global.System.Data.DataColumn("CodArticulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodArticulo)
+            Me.columnNomArticulo = New Global.System.Data.DataColumn("NomArticulo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomArticulo)
+            Me.columnD1 = New Global.System.Data.DataColumn("D1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD1)
+            Me.columnD2 = New Global.System.Data.DataColumn("D2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD2)
+            Me.columnD3 = New Global.System.Data.DataColumn("D3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD3)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnCodBarras = New Global.System.Data.DataColumn("CodBarras", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodBarras)
+            Me.columnExpr2 = New Global.System.Data.DataColumn("Expr2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr2)
+            Me.columnStockMinMax = New Global.System.Data.DataColumn("StockMinMax", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockMinMax)
+            Me.columnStockActual = New Global.System.Data.DataColumn("StockActual", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockActual)
+            Me.columnStockDiferencia = New Global.System.Data.DataColumn("StockDiferencia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStockDiferencia)
+            Me.columnCodProveedor = New Global.System.Data.DataColumn("CodProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodProveedor)
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnCodFamDepto = New Global.System.Data.DataColumn("CodFamDepto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodFamDepto)
+            Me.columnNomFamDepto = New Global.System.Data.DataColumn("NomFamDepto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomFamDepto)
         End Sub
 
         Public Function NewDtReposicionTyCRow() As DtReposicionTyCRow
@@ -6493,6 +10290,362 @@ Partial Public Class DsStock
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableDtReposicionTyC = CType(Me.Table,DtReposicionTyCDataTable)
+        End Sub
+        Public Property CodAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.CodAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodAlmacen' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.CodAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property NomAlmacen() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.NomAlmacenColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomAlmacen' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.NomAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property CodArticulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.CodArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodArticulo' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.CodArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property NomArticulo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.NomArticuloColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomArticulo' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.NomArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property D1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.D1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D1' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.D1Column) = value
+            End Set
+        End Property
+
+        Public Property D2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.D2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D2' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.D2Column) = value
+            End Set
+        End Property
+
+        Public Property D3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.D3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D3' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.D3Column) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property CodBarras() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.CodBarrasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodBarras' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.CodBarrasColumn) = value
+            End Set
+        End Property
+
+        Public Property Expr2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.Expr2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr2' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.Expr2Column) = value
+            End Set
+        End Property
+
+        Public Property StockMinMax() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.StockMinMaxColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockMinMax' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.StockMinMaxColumn) = value
+            End Set
+        End Property
+
+        Public Property StockActual() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.StockActualColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockActual' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.StockActualColumn) = value
+            End Set
+        End Property
+
+        Public Property StockDiferencia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.StockDiferenciaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'StockDiferencia' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.StockDiferenciaColumn) = value
+            End Set
+        End Property
+
+        Public Property CodProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.CodProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodProveedor' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.CodProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.CodigoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property CodFamDepto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.CodFamDeptoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodFamDepto' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.CodFamDeptoColumn) = value
+            End Set
+        End Property
+
+        Public Property NomFamDepto() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtReposicionTyC.NomFamDeptoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NomFamDepto' in table 'DtReposicionTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtReposicionTyC.NomFamDeptoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.CodAlmacenColumn)
+        End Function
+
+        Public Sub SetCodAlmacenNull()
+            Me(Me.tableDtReposicionTyC.CodAlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomAlmacenNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.NomAlmacenColumn)
+        End Function
+
+        Public Sub SetNomAlmacenNull()
+            Me(Me.tableDtReposicionTyC.NomAlmacenColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.CodArticuloColumn)
+        End Function
+
+        Public Sub SetCodArticuloNull()
+            Me(Me.tableDtReposicionTyC.CodArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.NomArticuloColumn)
+        End Function
+
+        Public Sub SetNomArticuloNull()
+            Me(Me.tableDtReposicionTyC.NomArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsD1Null() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.D1Column)
+        End Function
+
+        Public Sub SetD1Null()
+            Me(Me.tableDtReposicionTyC.D1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsD2Null() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.D2Column)
+        End Function
+
+        Public Sub SetD2Null()
+            Me(Me.tableDtReposicionTyC.D2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsD3Null() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.D3Column)
+        End Function
+
+        Public Sub SetD3Null()
+            Me(Me.tableDtReposicionTyC.D3Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableDtReposicionTyC.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodBarrasNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.CodBarrasColumn)
+        End Function
+
+        Public Sub SetCodBarrasNull()
+            Me(Me.tableDtReposicionTyC.CodBarrasColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsExpr2Null() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.Expr2Column)
+        End Function
+
+        Public Sub SetExpr2Null()
+            Me(Me.tableDtReposicionTyC.Expr2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStockMinMaxNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.StockMinMaxColumn)
+        End Function
+
+        Public Sub SetStockMinMaxNull()
+            Me(Me.tableDtReposicionTyC.StockMinMaxColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStockActualNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.StockActualColumn)
+        End Function
+
+        Public Sub SetStockActualNull()
+            Me(Me.tableDtReposicionTyC.StockActualColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsStockDiferenciaNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.StockDiferenciaColumn)
+        End Function
+
+        Public Sub SetStockDiferenciaNull()
+            Me(Me.tableDtReposicionTyC.StockDiferenciaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodProveedorNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.CodProveedorColumn)
+        End Function
+
+        Public Sub SetCodProveedorNull()
+            Me(Me.tableDtReposicionTyC.CodProveedorColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableDtReposicionTyC.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodFamDeptoNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.CodFamDeptoColumn)
+        End Function
+
+        Public Sub SetCodFamDeptoNull()
+            Me(Me.tableDtReposicionTyC.CodFamDeptoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNomFamDeptoNull() As Boolean
+            Return Me.IsNull(Me.tableDtReposicionTyC.NomFamDeptoColumn)
+        End Function
+
+        Public Sub SetNomFamDeptoNull()
+            Me(Me.tableDtReposicionTyC.NomFamDeptoColumn) = Global.System.Convert.DBNull
         End Sub
     End Class
 
