@@ -785,4 +785,41 @@ Partial Public Class StockSummaryBuilder
 
     End Sub
 
+    ''' <summary>
+    ''' Appends one line to the import report file.
+    ''' </summary>
+    Private Shared Sub WriteLogLine(ByVal logPath As String, ByVal text As String)
+        My.Computer.FileSystem.WriteAllText(logPath, text & vbCrLf, True)
+    End Sub
+
+    ''' <summary>
+    ''' True when the article code read from the file is made of digits only.
+    ''' </summary>
+    Private Shared Function IsNumericCode(ByVal codeText As String) As Boolean
+        If codeText = "" Then Return False
+        For Each c As Char In codeText
+            If Not Char.IsDigit(c) Then Return False
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Checks that a value read from the file is written as a plain number: an optional leading
+    ''' sign, digits and at most one decimal separator. Returns "" when it is, else the text.
+    ''' </summary>
+    Private Shared Function CheckNumberFormat(ByVal valueText As String) As String
+        Dim separators As Integer = 0
+        For i As Integer = 0 To valueText.Length - 1
+            Dim c As Char = valueText(i)
+            If Char.IsDigit(c) Then Continue For
+            If (c = "-"c OrElse c = "+"c) AndAlso i = 0 Then Continue For
+            If c = "."c OrElse c = ","c Then
+                separators += 1
+                If separators = 1 Then Continue For
+            End If
+            Return valueText
+        Next
+        Return ""
+    End Function
+
 End Class

@@ -59,7 +59,7 @@ Partial Public Class StockSummaryBuilder
         Dim obs2 As String = ficheroRapport.Trim
 
         'Si no existe el fichero salimos
-        If Runtime2.FileSystem.FileExists(obs1) = False Then
+        If My.Computer.FileSystem.FileExists(obs1) = False Then
             'Habrá que gestionar un mensaje que informe q no existe el fichero
             hayError = True
             'añadimos el mensaje de error al log de incidencias
@@ -108,7 +108,7 @@ Partial Public Class StockSummaryBuilder
         End Select
 
         'Comparamos la longitud o nº de campos mínimo con las medidas del fichero a analizar
-        contenido = Runtime2.FileSystem.ReadAllText(obs1)
+        contenido = My.Computer.FileSystem.ReadAllText(obs1)
 
         Select Case tipoLectura
 
@@ -126,7 +126,7 @@ Partial Public Class StockSummaryBuilder
                         hayError = True
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(8753), i1 + 1, valor)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                     End If
                 Next
@@ -157,7 +157,7 @@ Partial Public Class StockSummaryBuilder
                     codActual = valor.Substring(iniCodigo - 1, finCodigo - iniCodigo + 1).Trim
 
                     ' An all-zero code trims down to an empty string before the lookup.
-                    If ajly(codActual) = True Then
+                    If IsNumericCode(codActual) = True Then
                         'Quitamos los ceros a la izquierda de los codigos de articulo
                         codActual = codActual.TrimStart("0"c)
                     End If
@@ -172,7 +172,7 @@ Partial Public Class StockSummaryBuilder
                         hayError = True
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(8754), i1 + 1, valor, codAnterior)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                         articuloValido = False
                     Else
@@ -186,7 +186,7 @@ Partial Public Class StockSummaryBuilder
                         cambiaPrecio = False
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(13499), i1 + 1, valor, codAnterior)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                     End If
 
@@ -197,17 +197,17 @@ Partial Public Class StockSummaryBuilder
                         hayError = True
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(8755), i1 + 1, valor)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                     Else
                         ' A cost that parses is still rejected when ajmc returns any non-empty
                         ' text.
-                        If ajmc(valorCoste) <> "" Then
+                        If CheckNumberFormat(valorCoste) <> "" Then
                             hayError = True
                             esValidoCoste = False
                             If generarRapport = True Then
                                 sTitulo = String.Format(Traducs.Traducs.Traduc(8757), i1 + 1, valor)
-                                ajme(obs2, sTitulo)
+                                WriteLogLine(obs2, sTitulo)
                             End If
                         End If
                     End If
@@ -235,7 +235,7 @@ Partial Public Class StockSummaryBuilder
                         hayError = True
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(8761), i1 + 1, valor)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                     End If
                 Next
@@ -260,7 +260,7 @@ Partial Public Class StockSummaryBuilder
                     'Lectura del codigo de artículo
                     codActual = campos(campoCodigo - 1).Trim
 
-                    If ajly(codActual) = True Then
+                    If IsNumericCode(codActual) = True Then
                         'Quitamos los ceros a la izquierda de los codigos de articulo
                         codActual = codActual.TrimStart("0"c)
                     End If
@@ -272,7 +272,7 @@ Partial Public Class StockSummaryBuilder
                         hayError = True
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(8754), i1 + 1, valor, codAnterior)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                         articuloValido = False
                     Else
@@ -287,7 +287,7 @@ Partial Public Class StockSummaryBuilder
                         cambiaPrecio = False
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(13499), i1 + 1, valor, codAnterior)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                     End If
 
@@ -298,15 +298,15 @@ Partial Public Class StockSummaryBuilder
                         hayError = True
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(8755), i1 + 1, valor)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                     Else
-                        If ajmc(valorCoste) <> "" Then
+                        If CheckNumberFormat(valorCoste) <> "" Then
                             hayError = True
                             esValidoCoste = False
                             If generarRapport = True Then
                                 sTitulo = String.Format(Traducs.Traducs.Traduc(8757), i1 + 1, valor)
-                                ajme(obs2, sTitulo)
+                                WriteLogLine(obs2, sTitulo)
                             End If
                         End If
                     End If
@@ -333,7 +333,7 @@ Partial Public Class StockSummaryBuilder
                     hayError = True
                     If generarRapport = True Then
                         sTitulo = Traducs.Traducs.Traduc(8762)
-                        ajme(obs2, sTitulo)
+                        WriteLogLine(obs2, sTitulo)
                     End If
                 End If
 
@@ -356,7 +356,7 @@ Partial Public Class StockSummaryBuilder
                     'Lectura del codigo de artículo
                     codActual = lineas(i1 + lineaCodigo - 1).Trim
 
-                    If ajly(codActual) = True Then
+                    If IsNumericCode(codActual) = True Then
                         'Quitamos los ceros a la izquierda de los codigos de articulo
                         codActual = codActual.TrimStart("0"c)
                     End If
@@ -370,7 +370,7 @@ Partial Public Class StockSummaryBuilder
                             ' Block messages quote i1 + 1, the 1-based number of the block's first
                             ' line, not the number of the line that holds the code.
                             sTitulo = String.Format(Traducs.Traducs.Traduc(8763), i1 + 1)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                         articuloValido = False
                     Else
@@ -382,7 +382,7 @@ Partial Public Class StockSummaryBuilder
                         cambiaPrecio = False
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(13500), i1 + 1, codActual)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                     End If
 
@@ -393,15 +393,15 @@ Partial Public Class StockSummaryBuilder
                         hayError = True
                         If generarRapport = True Then
                             sTitulo = String.Format(Traducs.Traducs.Traduc(8764), i1 + 1)
-                            ajme(obs2, sTitulo)
+                            WriteLogLine(obs2, sTitulo)
                         End If
                     Else
-                        If ajmc(valorCoste) <> "" Then
+                        If CheckNumberFormat(valorCoste) <> "" Then
                             hayError = True
                             esValidoCoste = False
                             If generarRapport = True Then
                                 sTitulo = String.Format(Traducs.Traducs.Traduc(8766), i1 + 1)
-                                ajme(obs2, sTitulo)
+                                WriteLogLine(obs2, sTitulo)
                             End If
                         End If
                     End If
@@ -427,10 +427,10 @@ Partial Public Class StockSummaryBuilder
                 ' Delete and rename failures are caught rather than thrown. They set hayError and
                 ' their message goes to the report.
                 Try 'Borrar el archivo esté o no esté ya procesado
-                    Runtime2.FileSystem.DeleteFile(obs1)
+                    My.Computer.FileSystem.DeleteFile(obs1)
                 Catch ex As Exception
                     hayError = True
-                    ajme(obs2, ex.Message)
+                    WriteLogLine(obs2, ex.Message)
                 End Try
 
             Case Is = 3
@@ -445,7 +445,7 @@ Partial Public Class StockSummaryBuilder
                 ' "tarifa.txt" becomes "F" & yyyyMMdd-HHmmss & "-tarifa.txt", so earlier processed
                 ' files keep distinct names.
                 dateString = "F" & DateTime.Now.ToString("yyyyMMdd-HHmmss") & "-"
-                oldName = Runtime2.FileSystem.GetName(obs1)
+                oldName = My.Computer.FileSystem.GetName(obs1)
                 newName = dateString & oldName
                 ' The new name is put into the full path so the file stays in its original folder.
                 newFullTarget = obs1.Replace(oldName, newName)
@@ -454,11 +454,11 @@ Partial Public Class StockSummaryBuilder
                 ' file renamed by the first.
                 Try
                     'Renombramos el archivo de la tarifa procesada
-                    Runtime2.FileSystem.MoveFile(obs1, newFullTarget, True)
+                    My.Computer.FileSystem.MoveFile(obs1, newFullTarget, True)
 
                 Catch ex As Exception
                     hayError = True
-                    ajme(obs2, ex.Message)
+                    WriteLogLine(obs2, ex.Message)
                 End Try
 
         End Select
