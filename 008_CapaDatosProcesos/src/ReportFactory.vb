@@ -1171,6 +1171,27 @@ Partial Public Module ReportFactory
     End Function
 
     ''' <summary>
+    ''' Builds the listing of the given type and marks it with the kind it was asked for.
+    ''' </summary>
+    Public Function CreateReport(ByVal reportType As Type, ByVal kind As ReportKind) As ReportUtilCRXI.zClsListadoCrystal
+        Dim report As ReportUtilCRXI.zClsListadoCrystal = CType(Activator.CreateInstance(reportType), ReportUtilCRXI.zClsListadoCrystal)
+        report.ID = CInt(kind)
+        Return report
+    End Function
+
+    ''' <summary>
+    ''' Builds a custom listing by number (2000 up): an external listing whose layout is
+    ''' CrListado followed by the number, in the external listings' folder.
+    ''' </summary>
+    Public Function CreateReport(ByVal number As Integer) As ReportUtilCRXI.zClsListadoCrystal
+        Dim report As New ReportUtilCRXI.zClsListadoCrystal
+        report.ID = number
+        report.EsListadoExterno = True
+        report.FicheroCrystal = "CrListado" & number & ".rpt"
+        Return report
+    End Function
+
+    ''' <summary>
     ''' The numeric values of the members drive CreateReport, both in the Case matching and in the
     ''' 2000 threshold of its Else. Renumbering a member changes which branch handles it. A new
     ''' member needs its own Case, or it returns Nothing below 2000 and is built by number from 2000
