@@ -1388,21 +1388,21 @@ Public Class ArticleOrderMapper
         ' When the header type is 10, the stored weblink order type is sent in its place.
         Dim pwc As New WebLink_Comandos_InOut.Order With
             {
-            .PosId = pCd.mhb.Terminal,
-            .Type = If(pCd.mhb.Tipo = 10, pCd.mhb.Tipo_Comanda_Weblink, pCd.mhb.Tipo),
-            .Status = pCd.mhb.Estado,
-            .RoomNumber = pCd.mhb.Salon_Barra,
-            .TableNumber = pCd.mhb.Mesa,
-            .SurchargePercentage = CapaUtil.zDecimales.FPorcentaje(pCd.mhb.Recargo_Pct),
-            .SurchargeAmount = CapaUtil.zDecimales.FPrecioParaTotal(pCd.mhb.Recargo_Total),
-            .SurchargePct = pCd.mhb.Recargo_De_Pct,
-            .DiscountPercentage = CapaUtil.zDecimales.FPorcentaje(pCd.mhb.Dto_Pct),
-            .DiscountAmount = CapaUtil.zDecimales.FPrecioParaTotal(pCd.mhb.Dto_Total),
-            .DiscountPct = pCd.mhb.Dto_De_Pct,
-            .Tip = CapaUtil.zDecimales.FPrecioParaTotal(pCd.mhb.Propina),
-            .Total = CapaUtil.zDecimales.FPrecioParaTotal(pCd.mhb.Total_Con_Propina),
-            .VATIncluded = pCd.mhb.IVA_Incluido,
-            .OrderId = pCd.mhb.IdWeblink
+            .PosId = pCd.Cabecera.Terminal,
+            .Type = If(pCd.Cabecera.Tipo = 10, pCd.Cabecera.Tipo_Comanda_Weblink, pCd.Cabecera.Tipo),
+            .Status = pCd.Cabecera.Estado,
+            .RoomNumber = pCd.Cabecera.Salon_Barra,
+            .TableNumber = pCd.Cabecera.Mesa,
+            .SurchargePercentage = CapaUtil.zDecimales.FPorcentaje(pCd.Cabecera.Recargo_Pct),
+            .SurchargeAmount = CapaUtil.zDecimales.FPrecioParaTotal(pCd.Cabecera.Recargo_Total),
+            .SurchargePct = pCd.Cabecera.Recargo_De_Pct,
+            .DiscountPercentage = CapaUtil.zDecimales.FPorcentaje(pCd.Cabecera.Dto_Pct),
+            .DiscountAmount = CapaUtil.zDecimales.FPrecioParaTotal(pCd.Cabecera.Dto_Total),
+            .DiscountPct = pCd.Cabecera.Dto_De_Pct,
+            .Tip = CapaUtil.zDecimales.FPrecioParaTotal(pCd.Cabecera.Propina),
+            .Total = CapaUtil.zDecimales.FPrecioParaTotal(pCd.Cabecera.Total_Con_Propina),
+            .VATIncluded = pCd.Cabecera.IVA_Incluido,
+            .OrderId = pCd.Cabecera.IdWeblink
             }
 
         ' Surcharge carries a single figure chosen by the flag. Example: with Recargo_Pct 10 and
@@ -1414,11 +1414,11 @@ Public Class ArticleOrderMapper
         If pwc.DiscountPct Then pwc.Discount = pwc.DiscountPercentage Else pwc.Discount = pwc.DiscountAmount
         ' Dates are sent as UTC in the round-trip "o" format with the invariant culture, so they
         ' end in Z. ToComandaFromOrder parses them back to local time.
-        pwc.CreationDate = pCd.mhb.Hora_Apertura.ToUniversalTime.ToString("o", Globalization.CultureInfo.InvariantCulture)
-        pwc.ExecutionTime = pCd.mhb.HoraEjecucion.ToUniversalTime().ToString("o", Globalization.CultureInfo.InvariantCulture)
+        pwc.CreationDate = pCd.Cabecera.Hora_Apertura.ToUniversalTime.ToString("o", Globalization.CultureInfo.InvariantCulture)
+        pwc.ExecutionTime = pCd.Cabecera.HoraEjecucion.ToUniversalTime().ToString("o", Globalization.CultureInfo.InvariantCulture)
         ' The three notes are joined with no separator before trimming, so "Hot" and "Spicy"
         ' become "HotSpicy". ToMultichannelOrder joins them with spaces instead.
-        pwc.Comments = (pCd.mhb.Nota_Cabecera1 & pCd.mhb.Nota_Cabecera2 & pCd.mhb.Nota_Cabecera3).Trim
+        pwc.Comments = (pCd.Cabecera.Nota_Cabecera1 & pCd.Cabecera.Nota_Cabecera2 & pCd.Cabecera.Nota_Cabecera3).Trim
 
 
         'CUSTOMER
@@ -1426,24 +1426,24 @@ Public Class ArticleOrderMapper
 
         ' Header type 2 takes the customer code from Codigo_Cliente_SD. Every other type uses
         ' Codigo_Cliente.
-        If pCd.mhb.Tipo = 2 Then
-            orderCustomer.Id = CInt(pCd.mhb.Codigo_Cliente_SD)
+        If pCd.Cabecera.Tipo = 2 Then
+            orderCustomer.Id = CInt(pCd.Cabecera.Codigo_Cliente_SD)
         Else
-            orderCustomer.Id = CInt(pCd.mhb.Codigo_Cliente)
+            orderCustomer.Id = CInt(pCd.Cabecera.Codigo_Cliente)
         End If
 
-        orderCustomer.Name = pCd.mhb.Nombre_Cliente
-        orderCustomer.AddressStreet = pCd.mhb.Direccion_Entrega
-        orderCustomer.AddressNumber = pCd.mhb.Numero_Puerta_Entrega
-        orderCustomer.ZipCode = pCd.mhb.CP_Cliente
-        orderCustomer.City = pCd.mhb.Poblacion_Cliente
-        orderCustomer.LandlineNumber = pCd.mhb.Tel_Fijo_Cliente
-        orderCustomer.MobileNumber = pCd.mhb.Tel_Movil_Cliente
-        orderCustomer.Email = pCd.mhb.Email_Cliente
-        orderCustomer.TaxId = pCd.mhb.CIF_Cliente
+        orderCustomer.Name = pCd.Cabecera.Nombre_Cliente
+        orderCustomer.AddressStreet = pCd.Cabecera.Direccion_Entrega
+        orderCustomer.AddressNumber = pCd.Cabecera.Numero_Puerta_Entrega
+        orderCustomer.ZipCode = pCd.Cabecera.CP_Cliente
+        orderCustomer.City = pCd.Cabecera.Poblacion_Cliente
+        orderCustomer.LandlineNumber = pCd.Cabecera.Tel_Fijo_Cliente
+        orderCustomer.MobileNumber = pCd.Cabecera.Tel_Movil_Cliente
+        orderCustomer.Email = pCd.Cabecera.Email_Cliente
+        orderCustomer.TaxId = pCd.Cabecera.CIF_Cliente
         ' CShort raises an overflow exception when the stored value does not fit in 16 bits.
-        orderCustomer.TaxType = CShort(pCd.mhb.TipoDocumento_Cliente)
-        orderCustomer.CountryCode = CShort(pCd.mhb.PaisResidencia_Cliente)
+        orderCustomer.TaxType = CShort(pCd.Cabecera.TipoDocumento_Cliente)
+        orderCustomer.CountryCode = CShort(pCd.Cabecera.PaisResidencia_Cliente)
 
         pwc.Customer = orderCustomer
 
@@ -1451,14 +1451,14 @@ Public Class ArticleOrderMapper
         ' True. ToMultichannelOrder looks employees up in a list instead.
         pwc.OpeningEmployee = New WebLink_Comandos_InOut.Employee With
             {
-                .Id = CInt(pCd.mhb.Empleado_Apertura),
+                .Id = CInt(pCd.Cabecera.Empleado_Apertura),
                 .Name = "",
                 .Salesperson = True
             }
 
         pwc.LastEmployee = New WebLink_Comandos_InOut.Employee With
             {
-                .Id = CInt(pCd.mhb.Empleado_Ultimo),
+                .Id = CInt(pCd.Cabecera.Empleado_Ultimo),
                 .Name = "",
                 .Salesperson = True
             }
@@ -1591,67 +1591,67 @@ Public Class ArticleOrderMapper
 
         Dim pwc As New WebLink_Comandos_InOut.MultichannelOrder With
             {
-            .PosId = pCd.mhb.Terminal,
-            .Type = If(pCd.mhb.Tipo = 10, pCd.mhb.Tipo_Comanda_Weblink, pCd.mhb.Tipo),
-            .Status = pCd.mhb.Estado,
-            .RoomNumber = pCd.mhb.Salon_Barra,
-            .TableNumber = pCd.mhb.Mesa,
-            .SurchargePercentage = CapaUtil.zDecimales.FPorcentaje(pCd.mhb.Recargo_Pct),
-            .SurchargeAmount = CapaUtil.zDecimales.FPrecioParaTotal(pCd.mhb.Recargo_Total),
-            .SurchargePct = pCd.mhb.Recargo_De_Pct,
-            .DiscountPercentage = CapaUtil.zDecimales.FPorcentaje(pCd.mhb.Dto_Pct),
-            .DiscountAmount = CapaUtil.zDecimales.FPrecioParaTotal(pCd.mhb.Dto_Total),
-            .DiscountPct = pCd.mhb.Dto_De_Pct,
-            .Tip = CapaUtil.zDecimales.FPrecioParaTotal(pCd.mhb.Propina),
-            .Total = CapaUtil.zDecimales.FPrecioParaTotal(pCd.mhb.Total_Con_Propina),
-            .VATIncluded = pCd.mhb.IVA_Incluido,
-            .OrderId = pCd.mhb.IdWeblink,
-            .MarketplaceOrderId = pCd.mhb.IdMarketplace,
-            .MarketId = pCd.mhb.Market,
-            .MarketName = pCd.mhb.MarketName
+            .PosId = pCd.Cabecera.Terminal,
+            .Type = If(pCd.Cabecera.Tipo = 10, pCd.Cabecera.Tipo_Comanda_Weblink, pCd.Cabecera.Tipo),
+            .Status = pCd.Cabecera.Estado,
+            .RoomNumber = pCd.Cabecera.Salon_Barra,
+            .TableNumber = pCd.Cabecera.Mesa,
+            .SurchargePercentage = CapaUtil.zDecimales.FPorcentaje(pCd.Cabecera.Recargo_Pct),
+            .SurchargeAmount = CapaUtil.zDecimales.FPrecioParaTotal(pCd.Cabecera.Recargo_Total),
+            .SurchargePct = pCd.Cabecera.Recargo_De_Pct,
+            .DiscountPercentage = CapaUtil.zDecimales.FPorcentaje(pCd.Cabecera.Dto_Pct),
+            .DiscountAmount = CapaUtil.zDecimales.FPrecioParaTotal(pCd.Cabecera.Dto_Total),
+            .DiscountPct = pCd.Cabecera.Dto_De_Pct,
+            .Tip = CapaUtil.zDecimales.FPrecioParaTotal(pCd.Cabecera.Propina),
+            .Total = CapaUtil.zDecimales.FPrecioParaTotal(pCd.Cabecera.Total_Con_Propina),
+            .VATIncluded = pCd.Cabecera.IVA_Incluido,
+            .OrderId = pCd.Cabecera.IdWeblink,
+            .MarketplaceOrderId = pCd.Cabecera.IdMarketplace,
+            .MarketId = pCd.Cabecera.Market,
+            .MarketName = pCd.Cabecera.MarketName
             }
 
         If pwc.SurchargePct Then pwc.Surcharge = pwc.SurchargePercentage Else pwc.Surcharge = pwc.SurchargeAmount
         If pwc.DiscountPct Then pwc.Discount = pwc.DiscountPercentage Else pwc.Discount = pwc.DiscountAmount
-        pwc.CreationDate = pCd.mhb.Hora_Apertura.ToUniversalTime.ToString("o", Globalization.CultureInfo.InvariantCulture)
-        pwc.PreparationTime = pCd.mhb.HoraPreparacion.ToUniversalTime().ToString("o", Globalization.CultureInfo.InvariantCulture)
-        pwc.ExecutionTime = pCd.mhb.HoraEjecucion.ToUniversalTime().ToString("o", Globalization.CultureInfo.InvariantCulture)
+        pwc.CreationDate = pCd.Cabecera.Hora_Apertura.ToUniversalTime.ToString("o", Globalization.CultureInfo.InvariantCulture)
+        pwc.PreparationTime = pCd.Cabecera.HoraPreparacion.ToUniversalTime().ToString("o", Globalization.CultureInfo.InvariantCulture)
+        pwc.ExecutionTime = pCd.Cabecera.HoraEjecucion.ToUniversalTime().ToString("o", Globalization.CultureInfo.InvariantCulture)
         ' The notes are joined with spaces and trimmed only at the ends. Example: "A", "" and ""
         ' give "A", while "A", "" and "C" give "A  C" with two spaces.
-        pwc.Comments = (pCd.mhb.Nota_Cabecera1 & " " & pCd.mhb.Nota_Cabecera2 & " " & pCd.mhb.Nota_Cabecera3).Trim
+        pwc.Comments = (pCd.Cabecera.Nota_Cabecera1 & " " & pCd.Cabecera.Nota_Cabecera2 & " " & pCd.Cabecera.Nota_Cabecera3).Trim
 
 
         'CUSTOMER
         Dim orderCustomer As New BrabeRo.WebLink_Comandos_InOut.OrderCustomer
 
-        If pCd.mhb.Tipo = 2 Then
-            orderCustomer.Id = CInt(pCd.mhb.Codigo_Cliente_SD)
+        If pCd.Cabecera.Tipo = 2 Then
+            orderCustomer.Id = CInt(pCd.Cabecera.Codigo_Cliente_SD)
         Else
-            orderCustomer.Id = CInt(pCd.mhb.Codigo_Cliente)
+            orderCustomer.Id = CInt(pCd.Cabecera.Codigo_Cliente)
         End If
 
-        orderCustomer.Name = pCd.mhb.Nombre_Cliente
-        orderCustomer.AddressStreet = pCd.mhb.Direccion_Entrega
-        orderCustomer.AddressNumber = pCd.mhb.Numero_Puerta_Entrega
-        orderCustomer.ZipCode = pCd.mhb.CP_Cliente
-        orderCustomer.City = pCd.mhb.Poblacion_Cliente
+        orderCustomer.Name = pCd.Cabecera.Nombre_Cliente
+        orderCustomer.AddressStreet = pCd.Cabecera.Direccion_Entrega
+        orderCustomer.AddressNumber = pCd.Cabecera.Numero_Puerta_Entrega
+        orderCustomer.ZipCode = pCd.Cabecera.CP_Cliente
+        orderCustomer.City = pCd.Cabecera.Poblacion_Cliente
         ' Region and Country are always sent empty.
         orderCustomer.Region = ""
         orderCustomer.Country = ""
-        orderCustomer.LandlineNumber = pCd.mhb.Tel_Fijo_Cliente
-        orderCustomer.MobileNumber = pCd.mhb.Tel_Movil_Cliente
-        orderCustomer.Email = pCd.mhb.Email_Cliente
-        orderCustomer.TaxId = pCd.mhb.CIF_Cliente
-        orderCustomer.TaxType = CShort(pCd.mhb.TipoDocumento_Cliente)
-        orderCustomer.CountryCode = CShort(pCd.mhb.PaisResidencia_Cliente)
+        orderCustomer.LandlineNumber = pCd.Cabecera.Tel_Fijo_Cliente
+        orderCustomer.MobileNumber = pCd.Cabecera.Tel_Movil_Cliente
+        orderCustomer.Email = pCd.Cabecera.Email_Cliente
+        orderCustomer.TaxId = pCd.Cabecera.CIF_Cliente
+        orderCustomer.TaxType = CShort(pCd.Cabecera.TipoDocumento_Cliente)
+        orderCustomer.CountryCode = CShort(pCd.Cabecera.PaisResidencia_Cliente)
 
         pwc.Customer = orderCustomer
 
 
         ' If no employee in the list has this ID, Find returns the type's default, so the employee
         ' can come back as Nothing.
-        pwc.OpeningEmployee = pListEmployees.Find(Function(e) e.Id = pCd.mhb.Empleado_Apertura)
-        pwc.LastEmployee = pListEmployees.Find(Function(e) e.Id = pCd.mhb.Empleado_Ultimo)
+        pwc.OpeningEmployee = pListEmployees.Find(Function(e) e.Id = pCd.Cabecera.Empleado_Apertura)
+        pwc.LastEmployee = pListEmployees.Find(Function(e) e.Id = pCd.Cabecera.Empleado_Ultimo)
 
 
         'ITEMS

@@ -108,8 +108,8 @@ Partial Public Class ComandaMerger
         End If
 
         CType(comandaA.Lin(1), DsComandas.Comandas_LineasDataTable).AddComandas_LineasRow(lineaA)
-        ' B gets the new line only when its mhb is set, while A always gets it.
-        If comandaB.mhb IsNot Nothing Then CType(comandaB.Lin(1), DsComandas.Comandas_LineasDataTable).AddComandas_LineasRow(lineaB)
+        ' B gets the new line only when its Cabecera is set, while A always gets it.
+        If comandaB.Cabecera IsNot Nothing Then CType(comandaB.Lin(1), DsComandas.Comandas_LineasDataTable).AddComandas_LineasRow(lineaB)
 
         For Each componenteA As DsComandas.Comandas_MenusRow In componentesA
             Dim coincidente As DsComandas.Comandas_MenusRow = Nothing

@@ -9,6 +9,40 @@ Partial Public Class DocumentoVenta
     Inherits zMantenimiento
     Implements IDocumentoFiscalNativo
 
+#Region "Declaraciones"
+    Public Cabecera As DsDocumentos.Documentos_CabeceraRow
+
+    ''' <summary>
+    ''' The order and the customer of the sale that CargarDesdeComandas copies into this document.
+    ''' </summary>
+    Public Comanda As Order2
+    Public DatosCliente As SalesDocumentBase
+
+    ''' <summary>
+    ''' Each flag links one line table: 1 lines, 2 menus, 3 fast food, 4 supplements, 5 treatments,
+    ''' 6 lots and serials, 7 packs, 8 payments. A table left out stays Nothing in Lin.
+    ''' </summary>
+    Public Sub New(ByVal ConLineas As Boolean, ByVal ConMenus As Boolean, ByVal ConFastfood As Boolean, ByVal ConSuplementos As Boolean,
+                   ByVal ConTratamientos As Boolean, ByVal ConLotesNSerie As Boolean, ByVal ConPacks As Boolean, ByVal ConPagos As Boolean)
+        MyBase.New(0)
+
+        Dim Ds As New DsDocumentos
+        EnlaceCabecera(Ds.Documentos_Cabecera)
+        If ConLineas Then EnlaceLineas(1, Ds.Documentos_Lineas)
+        If ConMenus Then EnlaceLineas(2, Ds.Documentos_Menus)
+        If ConFastfood Then EnlaceLineas(3, Ds.Documentos_Fastfood)
+        If ConSuplementos Then EnlaceLineas(4, Ds.Documentos_Suplementos)
+        If ConTratamientos Then EnlaceLineas(5, Ds.Documentos_Tratamientos)
+        If ConLotesNSerie Then EnlaceLineas(6, Ds.Documentos_LotesNSerie)
+        If ConPacks Then EnlaceLineas(7, Ds.Documentos_Packs)
+        If ConPagos Then EnlaceLineas(8, Ds.Documentos_Pagos)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Cabecera = DirectCast(dr, DsDocumentos.Documentos_CabeceraRow)
+    End Sub
+#End Region
+
 #Region "Asignasr los valores iniciales de la tabla"
     ''' <summary>
     ''' Gives every header field a defined value before use. Dates start at zSQL.FechaMinima,

@@ -11,49 +11,49 @@ Partial Public Class FiscalInvoiceBuilder
     ''' </summary>
     Public Shared Function BuildFiscalInfo(ByVal documento As DocumentoVenta, ByVal regimenIva As VellaLio.Taxes.ES.RegimenIvaID, datosRectificacion As Object, Optional ByVal incluirTodasLineas As Boolean = False, Optional ByVal refrescarCliente As Boolean = False) As (info As FraCoreInfo, errorDesc As String)
         ' A missing document or header is treated as "nothing to report" rather than as an error.
-        If documento Is Nothing OrElse documento.guc Is Nothing Then Return (Nothing, "")
+        If documento Is Nothing OrElse documento.Cabecera Is Nothing Then Return (Nothing, "")
 
         Dim flags As DocumentoVenta.DocumentFlags = Nothing
         Dim tipoOrigen As TiposDocumento = CType(0, TiposDocumento)
         If datosRectificacion IsNot Nothing Then flags = CType(datosRectificacion, DocumentoVenta.DocumentFlags) : tipoOrigen = flags.haf
 
-        Dim tipoDocCliente As Decimal = documento.guc.TipoDocumento_Cliente
-        Dim nifCliente As String = documento.guc.CIF_Cliente
-        Dim paisCliente As Integer = documento.guc.PaisResidencia_Cliente
-        Dim nombreCliente As String = bjzd(documento.guc)
+        Dim tipoDocCliente As Decimal = documento.Cabecera.TipoDocumento_Cliente
+        Dim nifCliente As String = documento.Cabecera.CIF_Cliente
+        Dim paisCliente As Integer = documento.Cabecera.PaisResidencia_Cliente
+        Dim nombreCliente As String = bjzd(documento.Cabecera)
         ' A customer only counts when both a document type above zero and a NIF are present.
         ' Otherwise the recipient block is left empty.
         Dim tieneCliente As Boolean = tipoDocCliente > 0 AndAlso String.IsNullOrEmpty(nifCliente) = False
 
-        Dim tipoDocumento As TiposDocumento = hpj(documento.guc.Tipo)
+        Dim tipoDocumento As TiposDocumento = hpj(documento.Cabecera.Tipo)
         Dim tipoFiscal = hpj(tipoDocumento, tieneCliente, tipoOrigen)
         ' Item2 False means this document type produces no fiscal record, so the function returns
         ' without an error.
         If Not tipoFiscal.Item2 Then Return (Nothing, "")
 
-        If String.IsNullOrEmpty(documento.guc.Num_Habitacion_Hotel) = False Then Return (Nothing, "") ' Sólo deben indicarse en las facturas reales, no en las pro-forma
+        If String.IsNullOrEmpty(documento.Cabecera.Num_Habitacion_Hotel) = False Then Return (Nothing, "") ' Sólo deben indicarse en las facturas reales, no en las pro-forma
 
         Dim failModel As New FraCoreInfo
-        failModel.NIF_Emisor = documento.guc.VendedorNIF
+        failModel.NIF_Emisor = documento.Cabecera.VendedorNIF
         failModel.TipoDocumento = tipoFiscal.Item1
 
         If tieneCliente Then
             ' With refrescarCliente, the customer file is reloaded before validation. The header
             ' is overwritten too, so the sale itself keeps the corrected data.
-            If refrescarCliente AndAlso documento.guc.Codigo_Cliente > 0 Then
-                Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.agkz(documento.guc.Codigo_Cliente)
+            If refrescarCliente AndAlso documento.Cabecera.Codigo_Cliente > 0 Then
+                Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.agkz(documento.Cabecera.Codigo_Cliente)
                 If cliente IsNot Nothing Then
                     tipoDocCliente = cliente.TipoDocumento_Cliente
                     nifCliente = cliente.Nif
                     paisCliente = cliente.CodigoPaisResidencia_Cliente
-                    documento.guc.TipoDocumento_Cliente = tipoDocCliente
-                    documento.guc.CIF_Cliente = nifCliente
-                    documento.guc.PaisResidencia_Cliente = paisCliente
-                    documento.guc.Nombre_Cliente = cliente.Nombre_Fiscal
-                    documento.guc.Nombre_Fiscal_Largo = cliente.Nombre_Fiscal_Largo
-                    documento.guc.CP_Cliente = cliente.Codigo_Postal
-                    documento.guc.Direccion_Cliente = cliente.Direccion
-                    nombreCliente = bjzd(documento.guc)
+                    documento.Cabecera.TipoDocumento_Cliente = tipoDocCliente
+                    documento.Cabecera.CIF_Cliente = nifCliente
+                    documento.Cabecera.PaisResidencia_Cliente = paisCliente
+                    documento.Cabecera.Nombre_Cliente = cliente.Nombre_Fiscal
+                    documento.Cabecera.Nombre_Fiscal_Largo = cliente.Nombre_Fiscal_Largo
+                    documento.Cabecera.CP_Cliente = cliente.Codigo_Postal
+                    documento.Cabecera.Direccion_Cliente = cliente.Direccion
+                    nombreCliente = bjzd(documento.Cabecera)
                 End If
             End If
 
@@ -63,19 +63,19 @@ Partial Public Class FiscalInvoiceBuilder
             ' The customer file is reloaded only when it was not already reloaded above.
             ' Validation is then retried once.
             If participante.ValorID_Error <> "" Then
-                If refrescarCliente = False AndAlso documento.guc.Codigo_Cliente > 0 Then
-                    Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.agkz(documento.guc.Codigo_Cliente)
+                If refrescarCliente = False AndAlso documento.Cabecera.Codigo_Cliente > 0 Then
+                    Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.agkz(documento.Cabecera.Codigo_Cliente)
                     If cliente IsNot Nothing Then
                         tipoDocCliente = cliente.TipoDocumento_Cliente
                         nifCliente = cliente.Nif
                         paisCliente = cliente.CodigoPaisResidencia_Cliente
-                        documento.guc.TipoDocumento_Cliente = tipoDocCliente
-                        documento.guc.CIF_Cliente = nifCliente
-                        documento.guc.PaisResidencia_Cliente = paisCliente
-                        documento.guc.Nombre_Cliente = cliente.Nombre_Fiscal
-                        documento.guc.Nombre_Fiscal_Largo = cliente.Nombre_Fiscal_Largo
-                        documento.guc.CP_Cliente = cliente.Codigo_Postal
-                        documento.guc.Direccion_Cliente = cliente.Direccion
+                        documento.Cabecera.TipoDocumento_Cliente = tipoDocCliente
+                        documento.Cabecera.CIF_Cliente = nifCliente
+                        documento.Cabecera.PaisResidencia_Cliente = paisCliente
+                        documento.Cabecera.Nombre_Cliente = cliente.Nombre_Fiscal
+                        documento.Cabecera.Nombre_Fiscal_Largo = cliente.Nombre_Fiscal_Largo
+                        documento.Cabecera.CP_Cliente = cliente.Codigo_Postal
+                        documento.Cabecera.Direccion_Cliente = cliente.Direccion
                         nombreCliente = cliente.Nombre_Fiscal
 
                         participante.AsignarDesdeTipoDocumento_Cliente(nifCliente, tipoDocCliente, paisCliente)
@@ -90,21 +90,21 @@ Partial Public Class FiscalInvoiceBuilder
             failModel.Destinatario_TipoID = hpj(participante.TipoID)
             failModel.Destinatario_ValorID = participante.ValorID
             failModel.Destinatario_Descripcion = nombreCliente
-            failModel.Destinatario_CodigoPostal = documento.guc.CP_Cliente
-            failModel.Destinatario_Direccion = documento.guc.Direccion_Cliente
+            failModel.Destinatario_CodigoPostal = documento.Cabecera.CP_Cliente
+            failModel.Destinatario_Direccion = documento.Cabecera.Direccion_Cliente
             failModel.Destinatario_PaisAlfa2 = participante.IsoPaisIso2Letras
         End If
 
         ' The offset is taken once, so that the operation date uses the same offset as this run.
         Dim offset As TimeSpan = DateTimeOffset.Now.Offset
 
-        failModel.Serie = documento.guc.Serie
+        failModel.Serie = documento.Cabecera.Serie
         ' Convert.ToInt32 throws rather than truncating when the number does not fit an Int32.
-        failModel.Numero = Convert.ToInt32(documento.guc.Numero)
+        failModel.Numero = Convert.ToInt32(documento.Cabecera.Numero)
         failModel.FechaEmision = DateTimeOffset.Now
-        failModel.FechaOperacion = hpj(documento.guc, offset)
+        failModel.FechaOperacion = hpj(documento.Cabecera, offset)
         failModel.Descripcion = "Factura TPV"
-        failModel.ImporteTotal = documento.guc.Total_Documento
+        failModel.ImporteTotal = documento.Cabecera.Total_Documento
         If tipoDocumento = TiposDocumento.FacturaRectificativa Then
             failModel.FacturaRectificada_Serie = flags.hag
             failModel.FacturaRectificada_Numero = Convert.ToInt32(flags.hah)
@@ -148,11 +148,11 @@ Partial Public Class FiscalInvoiceBuilder
 
         ' Only the five header VAT slots are reported. A sixth rate would have no slot.
         failModel.DesgloseIva = New List(Of FraCoreInfo_DesgloseIva)
-        hpj(failModel.DesgloseIva, documento.guc.Base1, documento.guc.IVA1, documento.guc.Importe_IVA1, 0D, 0D)
-        hpj(failModel.DesgloseIva, documento.guc.Base2, documento.guc.IVA2, documento.guc.Importe_IVA2, 0D, 0D)
-        hpj(failModel.DesgloseIva, documento.guc.Base3, documento.guc.IVA3, documento.guc.Importe_IVA3, 0D, 0D)
-        hpj(failModel.DesgloseIva, documento.guc.Base4, documento.guc.IVA4, documento.guc.Importe_IVA4, 0D, 0D)
-        hpj(failModel.DesgloseIva, documento.guc.Base5, documento.guc.IVA5, documento.guc.Importe_IVA5, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.Cabecera.Base1, documento.Cabecera.IVA1, documento.Cabecera.Importe_IVA1, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.Cabecera.Base2, documento.Cabecera.IVA2, documento.Cabecera.Importe_IVA2, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.Cabecera.Base3, documento.Cabecera.IVA3, documento.Cabecera.Importe_IVA3, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.Cabecera.Base4, documento.Cabecera.IVA4, documento.Cabecera.Importe_IVA4, 0D, 0D)
+        hpj(failModel.DesgloseIva, documento.Cabecera.Base5, documento.Cabecera.IVA5, documento.Cabecera.Importe_IVA5, 0D, 0D)
 
         Return (failModel, "")
     End Function

@@ -38,7 +38,7 @@ Partial Public Class InvoiceCommandService
         _log.AnyadirMensaje("> FACTURAR COMANDA")
 
         ' Intermediate orders are rejected before any other check.
-        If order.Header.Tipo = CByte(CapaUtil.ModTiposTpv.TiposComanda.Intermedia) Then
+        If order.Cabecera.Tipo = CByte(CapaUtil.ModTiposTpv.TiposComanda.Intermedia) Then
             _log.AnyadirMensaje("  Imposible facturar: Tipo de comanda intermedia.")
             Return New InvoiceResult(InvoiceResult.ResultCode.Comanda_Intermedia)
         End If
@@ -50,7 +50,7 @@ Partial Public Class InvoiceCommandService
         End If
 
         ' Payments must cover the total including tip; paying more is allowed.
-        If order.PaidAmount < order.Header.Total_Con_Propina Then
+        If order.PaidAmount < order.Cabecera.Total_Con_Propina Then
             _log.AnyadirMensaje("  Imposible facturar: Importe pagos inferior al total.")
             Return New InvoiceResult(InvoiceResult.ResultCode.Importe_Pagos_Menor_Total)
         End If
@@ -100,20 +100,20 @@ Partial Public Class InvoiceCommandService
         seriesCatalog = seriesCommand.GetValue()
 
         Dim customerDocument = Me.GetCustomerDocument(order)
-        Dim invoiceSeries = Me.GetInvoiceSeries(order.Header, seriesCatalog)
+        Dim invoiceSeries = Me.GetInvoiceSeries(order.Cabecera, seriesCatalog)
         If invoiceSeries = "" Then
             _log.AnyadirMensaje("  Imposible facturar: Serie de facturación no definida.")
             Return New InvoiceResult(InvoiceResult.ResultCode.Serie_No_Definida)
         End If
 
         Dim targetSeries = invoiceSeries
-        Dim documentType = Me.GetDocumentType(order.Header)
+        Dim documentType = Me.GetDocumentType(order.Cabecera)
         If documentType = ModTiposTpv.TiposDocumento.No_Definido Then
             _log.AnyadirMensaje("  Imposible facturar: Tipo de documento no válido.")
             Return New InvoiceResult(InvoiceResult.ResultCode.Tipo_Documento_Pendiente_No_Permitido)
         End If
 
-        If order.Header.Tipo = ModTiposTpv.TiposComanda.SD Then
+        If order.Cabecera.Tipo = ModTiposTpv.TiposComanda.SD Then
             If Not customerDocument.IsExempt AndAlso Not customerDocument.IsRectified Then
                 _log.AnyadirMensaje("  Imposible facturar: Comanda de SD sin cliente.")
                 Return New InvoiceResult(InvoiceResult.ResultCode.SD_Sin_Cliente)
@@ -124,10 +124,10 @@ Partial Public Class InvoiceCommandService
             End If
             ' The terminal default driver fills in only a missing one. The second check rejects
             ' the order when no default is set either.
-            If order.Header.Repartidor = 0 Then
-                order.Header.Repartidor = terminalConfig.TerminalSettings.Repartidor_PorDefecto
+            If order.Cabecera.Repartidor = 0 Then
+                order.Cabecera.Repartidor = terminalConfig.TerminalSettings.Repartidor_PorDefecto
             End If
-            If order.Header.Repartidor = 0 Then
+            If order.Cabecera.Repartidor = 0 Then
                 _log.AnyadirMensaje("  Imposible facturar: Comanda de SD sin repartidor.")
                 Return New InvoiceResult(InvoiceResult.ResultCode.SD_Sin_Repartidor)
             End If
@@ -138,11 +138,11 @@ Partial Public Class InvoiceCommandService
             Return New InvoiceResult(InvoiceResult.ResultCode.Demo_Limite_Superado)
         End If
 
-        If order.Header.Total_Lineas = 0 Then
+        If order.Cabecera.Total_Lineas = 0 Then
             ' With no line total, a discount alone or a surcharge alone is rejected. Both together
             ' pass only when they cancel out, e.g. surcharge 5 and discount 5 giving Total_Comanda
             ' 0.
-            If (order.Header.Recargo_Total > 0 Xor order.Header.Dto_Total > 0) Or ((order.Header.Recargo_Total > 0 AndAlso order.Header.Dto_Total > 0) AndAlso order.Header.Total_Comanda <> 0) Then
+            If (order.Cabecera.Recargo_Total > 0 Xor order.Cabecera.Dto_Total > 0) Or ((order.Cabecera.Recargo_Total > 0 AndAlso order.Cabecera.Dto_Total > 0) AndAlso order.Cabecera.Total_Comanda <> 0) Then
                 _log.AnyadirMensaje("  Imposible facturar: Comanda con total cero, descuento y recargo.")
                 Return New InvoiceResult(InvoiceResult.ResultCode.Comanda_Con_Total_Cero_y_Descuento)
             End If
@@ -153,7 +153,7 @@ Partial Public Class InvoiceCommandService
             Return New InvoiceResult(InvoiceResult.ResultCode.Mas_De_Cinco_IVAs)
         End If
 
-        Dim deliveredAmount = order.Header.Importe_Entregado
+        Dim deliveredAmount = order.Cabecera.Importe_Entregado
 
 
         Dim header = New DocumentHeader
@@ -162,7 +162,7 @@ Partial Public Class InvoiceCommandService
         header.DocumentSeries = targetSeries
         header.DocumentType = documentType
 
-        header.SubtotalAmount = order.Header.Total_Con_Propina
+        header.SubtotalAmount = order.Cabecera.Total_Con_Propina
 
         header.IsSynced = False
         ' IsSynced ends True only when the order has at least one payment row. Each payment adds
@@ -189,7 +189,7 @@ Partial Public Class InvoiceCommandService
 
         Dim alternativeSeries = ""
         If order.UsesAlternativeSeries Then
-            alternativeSeries = seriesCatalog.GetAlternativeSeries(CType(order.Header.Tipo, TiposComanda))
+            alternativeSeries = seriesCatalog.GetAlternativeSeries(CType(order.Cabecera.Tipo, TiposComanda))
         End If
         If alternativeSeries <> "" Then
             header.DocumentSeries = alternativeSeries
@@ -208,12 +208,12 @@ Partial Public Class InvoiceCommandService
             End If
 
             If order.IsPendingInvoice Then
-                header.DocumentSeries = seriesCatalog.GetPendingSeries(CType(order.Header.Tipo, TiposComanda))
+                header.DocumentSeries = seriesCatalog.GetPendingSeries(CType(order.Cabecera.Tipo, TiposComanda))
                 usesPendingSeries = True
             End If
         Else
             If order.IsPendingInvoice Then
-                header.DocumentSeries = seriesCatalog.GetPendingSeries(CType(order.Header.Tipo, TiposComanda))
+                header.DocumentSeries = seriesCatalog.GetPendingSeries(CType(order.Cabecera.Tipo, TiposComanda))
                 usesPendingSeries = True
             End If
 
@@ -224,12 +224,12 @@ Partial Public Class InvoiceCommandService
             End If
         End If
 
-        If order.Header.Regalo Then
-            header.DocumentSeries = seriesCatalog.GetGiftSeries(CType(order.Header.Tipo, TiposComanda))
+        If order.Cabecera.Regalo Then
+            header.DocumentSeries = seriesCatalog.GetGiftSeries(CType(order.Cabecera.Tipo, TiposComanda))
         End If
 
-        If order.Header.ComandaFacturada_Weblink Then
-            header.DocumentSeries = seriesCatalog.GetWeblinkSeries(CType(order.Header.Tipo, TiposComanda))
+        If order.Cabecera.ComandaFacturada_Weblink Then
+            header.DocumentSeries = seriesCatalog.GetWeblinkSeries(CType(order.Cabecera.Tipo, TiposComanda))
             usesPendingSeries = True
             isWeblink = True
         End If
@@ -239,7 +239,7 @@ Partial Public Class InvoiceCommandService
         ' ticket-zero series) OrElse (weblink order on a weblink series). Either case turns the
         ' document into Ticket_0 and records which route caused it for the series check below.
         If usesPendingSeries AndAlso seriesCatalog.IsTicketZeroSeries(header.DocumentSeries) OrElse
-           order.Header.ComandaFacturada_Weblink AndAlso seriesCatalog.IsWeblinkSeries(header.DocumentSeries) Then
+           order.Cabecera.ComandaFacturada_Weblink AndAlso seriesCatalog.IsWeblinkSeries(header.DocumentSeries) Then
 
             header.DocumentType = ModTiposTpv.TiposDocumento.Ticket_0
             isTicketZero = True
@@ -336,17 +336,17 @@ Partial Public Class InvoiceCommandService
         ' Gift points are added before the document is created because CreateDocument reads the
         ' order. The failure branch below subtracts the same amount so the order is left as it
         ' was.
-        order.Header.Puntos_Regalo += header.DiscountAmount
+        order.Cabecera.Puntos_Regalo += header.DiscountAmount
 
         Dim document = New DocumentoVenta(True, True, True, True, True, True, True, True)
         errorMessage = document.CreateDocument(header, order, terminal, documentSeries, documentNumber, workDate, shiftNumber, customerDocument, isTest, Nothing, employee, 0D, 0D, 0D)
         If errorMessage <> "" Then
             _log.AnyadirMensaje(String.Format("  Imposible facturar: Error al crear el documento {0} ({1}).", documentNumber, errorMessage))
-            order.Header.Puntos_Regalo -= header.DiscountAmount
+            order.Cabecera.Puntos_Regalo -= header.DiscountAmount
             ' The reserved number is returned so the series has no gap. If that fails too, a
             ' separate result code is returned, because the counter has skipped a number.
             If Not ReleaseDocumentNumber(documentSeries, documentNumber, _log) Then
-                _log.AnyadirMensaje(String.Format("  Error retrocediendo el contador de documentos. Salto en {0}.", document.Header.Numero))
+                _log.AnyadirMensaje(String.Format("  Error retrocediendo el contador de documentos. Salto en {0}.", document.Cabecera.Numero))
                 Return New InvoiceResult(InvoiceResult.ResultCode.Error_Retrocediendo_Contador)
             End If
             Return New InvoiceResult(InvoiceResult.ResultCode.Error_Creando_Documento)
@@ -358,23 +358,23 @@ Partial Public Class InvoiceCommandService
         ' are net of gift points, e.g. 30 earned minus 10 gift adds 20.
         If header.DocumentType <> ModTiposTpv.TiposDocumento.Ticket_0 Then
             If terminalConfig.HasLoyalty Then
-                If document.Header.Total_Puntos <> 0 OrElse document.Header.Total_Puntos_Regalo <> 0 Then
+                If document.Cabecera.Total_Puntos <> 0 OrElse document.Cabecera.Total_Puntos_Regalo <> 0 Then
                     loyaltyMessage = ""
-                    customerDocument.AddLoyaltyPoints(document.Header.Total_Puntos - document.Header.Total_Puntos_Regalo, workDate, document.Header.Terminal, loyaltyMessage)
+                    customerDocument.AddLoyaltyPoints(document.Cabecera.Total_Puntos - document.Cabecera.Total_Puntos_Regalo, workDate, document.Cabecera.Terminal, loyaltyMessage)
                 End If
             End If
-            document.Header.Puntos_Acumulados = customerDocument.GetAccumulatedPoints(String.Empty)
+            document.Cabecera.Puntos_Acumulados = customerDocument.GetAccumulatedPoints(String.Empty)
         End If
 
         ' Invoicing is blocked only when Ticket_0 came from the pending or weblink series rule.
-        If document.Header.Tipo = ModTiposTpv.TiposDocumento.Ticket_0 Then
+        If document.Cabecera.Tipo = ModTiposTpv.TiposDocumento.Ticket_0 Then
             If isTicketZero Then
-                document.Header.FacturacionBloqueada = True
+                document.Cabecera.FacturacionBloqueada = True
             End If
         End If
 
 
-        document.Header.CadenaBalanzaBDP = ""
+        document.Cabecera.CadenaBalanzaBDP = ""
 
 
         If order.HasLoyalty Then
@@ -382,7 +382,7 @@ Partial Public Class InvoiceCommandService
             ' logged and do not stop the invoice.
             Try
                 Dim provider = LoyaltyService.GetProvider()
-                _log.AnyadirMensaje(String.Format("  Enviando factura {0} a fidelización {1}...", document.Header.Numero_Documento, provider.ProviderCode))
+                _log.AnyadirMensaje(String.Format("  Enviando factura {0} a fidelización {1}...", document.Cabecera.Numero_Documento, provider.ProviderCode))
 
 
                 Dim coupons = order.GetCoupons()
@@ -390,11 +390,11 @@ Partial Public Class InvoiceCommandService
 
 
                 If Not sendResult.Item1 Then
-                    _log.AnyadirMensaje(String.Format("  Error enviando la factura {0} a fidelización {1}: {2}", document.Header.Numero_Documento, provider.ProviderCode, sendResult.Item2))
+                    _log.AnyadirMensaje(String.Format("  Error enviando la factura {0} a fidelización {1}: {2}", document.Cabecera.Numero_Documento, provider.ProviderCode, sendResult.Item2))
                 End If
 
             Catch ex As Exception
-                _log.AnyadirMensaje(String.Format("  Excepción enviando la factura {0} a fidelización: {1}", document.Header.Numero_Documento, ex.Message))
+                _log.AnyadirMensaje(String.Format("  Excepción enviando la factura {0} a fidelización: {1}", document.Cabecera.Numero_Documento, ex.Message))
             End Try
         End If
 
@@ -423,17 +423,17 @@ Partial Public Class InvoiceCommandService
         _catalogHolder.PublishDocument(document).GetStatus()
 
         ' Only table orders hold a table to free.
-        If order.Header.Tipo = ModTiposTpv.TiposComanda.Mesa Then
-            CapaDatos_Gestion.TableManager.ReleaseTable(order.Header.Salon_Barra, order.Header.Numero_Referencia, False)
+        If order.Cabecera.Tipo = ModTiposTpv.TiposComanda.Mesa Then
+            CapaDatos_Gestion.TableManager.ReleaseTable(order.Cabecera.Salon_Barra, order.Cabecera.Numero_Referencia, False)
         End If
 
-        OrderHistory.RegisterInvoice(order, document.Header.Numero_Documento, document.Header.Serie, document.Header.Numero)
+        OrderHistory.RegisterInvoice(order, document.Cabecera.Numero_Documento, document.Cabecera.Serie, document.Cabecera.Numero)
 
         _priceCatalog.CloseOrder(order, terminal)
 
-        CloseKitchenOrder(CType(order.Header.Tipo, TiposComanda), order.Header.Num_Comanda_Cocina, terminalConfig)
+        CloseKitchenOrder(CType(order.Cabecera.Tipo, TiposComanda), order.Cabecera.Num_Comanda_Cocina, terminalConfig)
 
-        _log.AnyadirMensaje(String.Format("Documento {0} generado correctamente.", document.Header.Numero_Documento))
+        _log.AnyadirMensaje(String.Format("Documento {0} generado correctamente.", document.Cabecera.Numero_Documento))
 
         Return New InvoiceResult(document)
 

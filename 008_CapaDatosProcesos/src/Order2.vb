@@ -5,6 +5,75 @@ Imports CapaDatos_Gestion
 Partial Public Class Order2
    Inherits CapaUtil.zMantenimiento
 
+#Region "Declaraciones"
+   ''' <summary>
+   ''' Line table slots, in the order the constructor's flags link them.
+   ''' </summary>
+   Public Enum Tabla
+      Lineas = 1
+      Comentarios = 2
+      Menus = 3
+      Suplementos = 4
+      Fastfood = 5
+      Tratamientos = 6
+      LotesNSerie = 7
+      Packs = 8
+      Pagos = 9
+   End Enum
+
+   ''' <summary>
+   ''' Result of mht: 0 no differences, 1 the other copy (mgu) does not exist, 2 differences found,
+   ''' 3 this order does not exist.
+   ''' </summary>
+   Public Enum ComparisonResult
+      ninguno = 0
+      existeSóloEnDocumento = 1
+      diferencias = 2
+      existeSóloEnComanda = 3
+   End Enum
+
+   Public Cabecera As CapaDatos.DsComandas.Comandas_CabeceraRow
+
+   ''' <summary>
+   ''' The other copy of this order that mht compares against.
+   ''' </summary>
+   Public mgu As Order2
+
+   ''' <summary>
+   ''' Each flag links one line table, in the order of Tabla. A table left out stays Nothing in Lin.
+   ''' </summary>
+   Public Sub New(ByVal ConLineas As Boolean, ByVal ConComentarios As Boolean, ByVal ConMenus As Boolean, ByVal ConSuplementos As Boolean,
+                  ByVal ConFastfood As Boolean, ByVal ConTratamientos As Boolean, ByVal ConLotesNSerie As Boolean, ByVal ConPacks As Boolean,
+                  ByVal ConPagos As Boolean)
+      MyBase.New(0)
+
+      Dim Ds As New CapaDatos.DsComandas
+      EnlaceCabecera(Ds.Comandas_Cabecera)
+      If ConLineas Then EnlaceLineas(Tabla.Lineas, Ds.Comandas_Lineas)
+      If ConComentarios Then EnlaceLineas(Tabla.Comentarios, Ds.Comandas_Comentarios)
+      If ConMenus Then EnlaceLineas(Tabla.Menus, Ds.Comandas_Menus)
+      If ConSuplementos Then EnlaceLineas(Tabla.Suplementos, Ds.Comandas_Suplementos)
+      If ConFastfood Then EnlaceLineas(Tabla.Fastfood, Ds.Comandas_Fastfood)
+      If ConTratamientos Then EnlaceLineas(Tabla.Tratamientos, Ds.Comandas_Tratamientos)
+      If ConLotesNSerie Then EnlaceLineas(Tabla.LotesNSerie, Ds.Comandas_LotesNSerie)
+      If ConPacks Then EnlaceLineas(Tabla.Packs, Ds.Comandas_Packs)
+      If ConPagos Then EnlaceLineas(Tabla.Pagos, Ds.Comandas_Pagos)
+   End Sub
+
+   Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+      Cabecera = DirectCast(dr, CapaDatos.DsComandas.Comandas_CabeceraRow)
+   End Sub
+
+   ''' <summary>
+   ''' True while the order holds any line.
+   ''' </summary>
+   Public ReadOnly Property bcdm As Boolean
+      Get
+         Return Lin(Tabla.Lineas) IsNot Nothing AndAlso Lin(Tabla.Lineas).Select().Length > 0
+      End Get
+   End Property
+#End Region
+
 
    ''' <summary>
    ''' Devuelve 0 si no hay diferencias. Devuelve en general 1 si la comanda o documento NO existe y otro valor si ha habido cambios.
@@ -49,47 +118,47 @@ Partial Public Class Order2
       ElseIf Lin(Tabla.Pagos).Select().Count() <> mgu.Lin(Tabla.Pagos).Select().Count() Then
          hayDifs = ComparisonResult.diferencias
 
-      ElseIf Me.mhb.Total_Lineas <> mgu.mhb.Total_Lineas Then
+      ElseIf Me.Cabecera.Total_Lineas <> mgu.Cabecera.Total_Lineas Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Total_Con_Propina <> mgu.mhb.Total_Con_Propina Then
+      ElseIf Me.Cabecera.Total_Con_Propina <> mgu.Cabecera.Total_Con_Propina Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Dto_Total <> mgu.mhb.Dto_Total Then
+      ElseIf Me.Cabecera.Dto_Total <> mgu.Cabecera.Dto_Total Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Recargo_Total <> mgu.mhb.Recargo_Total Then
+      ElseIf Me.Cabecera.Recargo_Total <> mgu.Cabecera.Recargo_Total Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Propina <> mgu.mhb.Propina Then
+      ElseIf Me.Cabecera.Propina <> mgu.Cabecera.Propina Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Comensales <> mgu.mhb.Comensales Then
+      ElseIf Me.Cabecera.Comensales <> mgu.Cabecera.Comensales Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Codigo_Cliente <> mgu.mhb.Codigo_Cliente Then
+      ElseIf Me.Cabecera.Codigo_Cliente <> mgu.Cabecera.Codigo_Cliente Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Codigo_Cliente_SD <> mgu.mhb.Codigo_Cliente_SD Then
+      ElseIf Me.Cabecera.Codigo_Cliente_SD <> mgu.Cabecera.Codigo_Cliente_SD Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Nombre_Cliente <> mgu.mhb.Nombre_Cliente Then
+      ElseIf Me.Cabecera.Nombre_Cliente <> mgu.Cabecera.Nombre_Cliente Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Nombre_Fiscal_Largo <> mgu.mhb.Nombre_Fiscal_Largo Then
+      ElseIf Me.Cabecera.Nombre_Fiscal_Largo <> mgu.Cabecera.Nombre_Fiscal_Largo Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.CIF_Cliente <> mgu.mhb.CIF_Cliente Then
+      ElseIf Me.Cabecera.CIF_Cliente <> mgu.Cabecera.CIF_Cliente Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.SubCliente <> mgu.mhb.SubCliente Then
+      ElseIf Me.Cabecera.SubCliente <> mgu.Cabecera.SubCliente Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Base1 <> mgu.mhb.Base1 Then
+      ElseIf Me.Cabecera.Base1 <> mgu.Cabecera.Base1 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Base2 <> mgu.mhb.Base2 Then
+      ElseIf Me.Cabecera.Base2 <> mgu.Cabecera.Base2 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Base3 <> mgu.mhb.Base3 Then
+      ElseIf Me.Cabecera.Base3 <> mgu.Cabecera.Base3 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Base4 <> mgu.mhb.Base4 Then
+      ElseIf Me.Cabecera.Base4 <> mgu.Cabecera.Base4 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Base5 <> mgu.mhb.Base5 Then
+      ElseIf Me.Cabecera.Base5 <> mgu.Cabecera.Base5 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Importe_Entregado <> mgu.mhb.Importe_Entregado Then
+      ElseIf Me.Cabecera.Importe_Entregado <> mgu.Cabecera.Importe_Entregado Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Nota_Cabecera1 <> mgu.mhb.Nota_Cabecera1 Then
+      ElseIf Me.Cabecera.Nota_Cabecera1 <> mgu.Cabecera.Nota_Cabecera1 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Nota_Cabecera2 <> mgu.mhb.Nota_Cabecera2 Then
+      ElseIf Me.Cabecera.Nota_Cabecera2 <> mgu.Cabecera.Nota_Cabecera2 Then
          hayDifs = ComparisonResult.diferencias
-      ElseIf Me.mhb.Nota_Cabecera3 <> mgu.mhb.Nota_Cabecera3 Then
+      ElseIf Me.Cabecera.Nota_Cabecera3 <> mgu.Cabecera.Nota_Cabecera3 Then
          hayDifs = ComparisonResult.diferencias
       Else
          'Buscar líneas por linea única. Buscar: unidades, descr, precios, descuento, suplementos, invit y motivo, total línea y los campos importantes que pueden cambiar en el recibo
@@ -361,11 +430,11 @@ Partial Public Class Order2
          nuLin = DirectCast(comandaAtrapar.Lin(Tabla.Lineas).NewRow(), CapaDatos.DsComandas.Comandas_LineasRow)
 
          ' ##      COMANDA GESTION
-         nuLin.Tipo = comandaAtrapar.mhb.Tipo
-         nuLin.Salon_Barra = comandaAtrapar.mhb.Salon_Barra
-         nuLin.Numero_Referencia = comandaAtrapar.mhb.Numero_Referencia
+         nuLin.Tipo = comandaAtrapar.Cabecera.Tipo
+         nuLin.Salon_Barra = comandaAtrapar.Cabecera.Salon_Barra
+         nuLin.Numero_Referencia = comandaAtrapar.Cabecera.Numero_Referencia
 
-         nuLin.Terminal = comandaAtrapar.mhb.Terminal
+         nuLin.Terminal = comandaAtrapar.Cabecera.Terminal
 
          ' Each row is added at the end of the iteration, so the next maximum includes it.
          nuLin.Linea = comandaAtrapar.Lineas_MaximoValorEntero(Tabla.Lineas) + 1
@@ -578,7 +647,7 @@ Partial Public Class Order2
 
          nuLin.GUID_Descuento = zGUID.VALOR_NULO
 
-         nuLin.Terminal_Destino_Separacion = comandaAtrapar.mhb.Terminal
+         nuLin.Terminal_Destino_Separacion = comandaAtrapar.Cabecera.Terminal
          nuLin.Linea_Aparcada = False
 
          nuLin.Vending = False
@@ -616,10 +685,10 @@ Partial Public Class Order2
          ' belongs to this order.
          zDatos.CopiaDataRow(nuevaLinea, LineaComanda)
 
-         nuevaLinea.Tipo = mhb.Tipo
-         nuevaLinea.Salon_Barra = mhb.Salon_Barra
-         nuevaLinea.Numero_Referencia = mhb.Numero_Referencia
-         nuevaLinea.Terminal = mhb.Terminal
+         nuevaLinea.Tipo = Cabecera.Tipo
+         nuevaLinea.Salon_Barra = Cabecera.Salon_Barra
+         nuevaLinea.Numero_Referencia = Cabecera.Numero_Referencia
+         nuevaLinea.Terminal = Cabecera.Terminal
 
          ' A forced number is used as given; this method does not check that it is free.
          If numLineaDestinoFrozada > 0 Then
@@ -635,7 +704,7 @@ Partial Public Class Order2
 
          ' Lines with Tipo 1 keep their price, VAT code and rate exactly as copied.
          If LineaComanda.Tipo <> 1 Then
-            If IvaIncluidoOriginal <> mhb.IVA_Incluido Then
+            If IvaIncluidoOriginal <> Cabecera.IVA_Incluido Then
                If IvaIncluidoOriginal Then
                   ' Converts at the source line's rate before the destination rate replaces it
                   ' below. Example: 12.10 at 21% becomes FPrecio(12.10 / 1.21) = 10.00.
@@ -672,10 +741,10 @@ Partial Public Class Order2
          For Each comOrigen As CapaDatos.DsComandas.Comandas_ComentariosRow In ComandaOrigen.Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '0' AND Linea_Desglose = '0'", LineaComanda.Linea))
             Dim comNuevo As CapaDatos.DsComandas.Comandas_ComentariosRow = DirectCast(Lin(Tabla.Comentarios).NewRow(), CapaDatos.DsComandas.Comandas_ComentariosRow)
             zDatos.CopiaDataRow(comNuevo, comOrigen)
-            comNuevo.Tipo = mhb.Tipo
-            comNuevo.Salon_Barra = mhb.Salon_Barra
-            comNuevo.Numero_Referencia = mhb.Numero_Referencia
-            comNuevo.Terminal = mhb.Terminal
+            comNuevo.Tipo = Cabecera.Tipo
+            comNuevo.Salon_Barra = Cabecera.Salon_Barra
+            comNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            comNuevo.Terminal = Cabecera.Terminal
             comNuevo.Linea_Comandas = nuevaLinea.Linea
             comNuevo.Tipo_Desglose = comOrigen.Tipo_Desglose
             comNuevo.Linea_Desglose = comOrigen.Linea_Desglose
@@ -689,10 +758,10 @@ Partial Public Class Order2
          For Each menuOrigen As CapaDatos.DsComandas.Comandas_MenusRow In ComandaOrigen.Lin(Tabla.Menus).Select("Linea_Comanda = " & LineaComanda.Linea)
             Dim menuNuevo As CapaDatos.DsComandas.Comandas_MenusRow = DirectCast(Lin(Tabla.Menus).NewRow(), CapaDatos.DsComandas.Comandas_MenusRow)
             zDatos.CopiaDataRow(menuNuevo, menuOrigen)
-            menuNuevo.Tipo = mhb.Tipo
-            menuNuevo.Salon_Barra = mhb.Salon_Barra
-            menuNuevo.Numero_Referencia = mhb.Numero_Referencia
-            menuNuevo.Terminal = mhb.Terminal
+            menuNuevo.Tipo = Cabecera.Tipo
+            menuNuevo.Salon_Barra = Cabecera.Salon_Barra
+            menuNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            menuNuevo.Terminal = Cabecera.Terminal
             menuNuevo.Linea_Comanda = nuevaLinea.Linea
             ' Menu rows keep their origin number, unlike the other child tables. That lets the
             ' comment filter just below match menuNuevo.Linea against the origin's Linea_Desglose.
@@ -702,10 +771,10 @@ Partial Public Class Order2
             For Each comOrigen As CapaDatos.DsComandas.Comandas_ComentariosRow In ComandaOrigen.Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '{1}' AND Linea_Desglose = '{2}'", LineaComanda.Linea, 1, menuNuevo.Linea))
                Dim comNuevo As CapaDatos.DsComandas.Comandas_ComentariosRow = DirectCast(Lin(Tabla.Comentarios).NewRow(), CapaDatos.DsComandas.Comandas_ComentariosRow)
                zDatos.CopiaDataRow(comNuevo, comOrigen)
-               comNuevo.Tipo = mhb.Tipo
-               comNuevo.Salon_Barra = mhb.Salon_Barra
-               comNuevo.Numero_Referencia = mhb.Numero_Referencia
-               comNuevo.Terminal = mhb.Terminal
+               comNuevo.Tipo = Cabecera.Tipo
+               comNuevo.Salon_Barra = Cabecera.Salon_Barra
+               comNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+               comNuevo.Terminal = Cabecera.Terminal
                comNuevo.Linea_Comandas = nuevaLinea.Linea
                ' Menu comments carry Tipo_Desglose 1 and point at their menu row through
                ' Linea_Desglose.
@@ -724,10 +793,10 @@ Partial Public Class Order2
          For Each fastOrigen As CapaDatos.DsComandas.Comandas_FastfoodRow In ComandaOrigen.Lin(Tabla.Fastfood).Select("Linea_Comanda = " & LineaComanda.Linea)
             Dim fastNuevo As CapaDatos.DsComandas.Comandas_FastfoodRow = DirectCast(Lin(Tabla.Fastfood).NewRow(), CapaDatos.DsComandas.Comandas_FastfoodRow)
             zDatos.CopiaDataRow(fastNuevo, fastOrigen)
-            fastNuevo.Tipo = mhb.Tipo
-            fastNuevo.Salon_Barra = mhb.Salon_Barra
-            fastNuevo.Numero_Referencia = mhb.Numero_Referencia
-            fastNuevo.Terminal = mhb.Terminal
+            fastNuevo.Tipo = Cabecera.Tipo
+            fastNuevo.Salon_Barra = Cabecera.Salon_Barra
+            fastNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            fastNuevo.Terminal = Cabecera.Terminal
             fastNuevo.Linea_Comanda = nuevaLinea.Linea
             ' Fastfood, treatment, pack and supplement rows get the next free number in this
             ' order.
@@ -739,10 +808,10 @@ Partial Public Class Order2
          For Each tratOrigen As CapaDatos.DsComandas.Comandas_TratamientosRow In ComandaOrigen.Lin(Tabla.Tratamientos).Select("Linea_Comanda = " & LineaComanda.Linea)
             Dim tratNuevo As CapaDatos.DsComandas.Comandas_TratamientosRow = DirectCast(Lin(Tabla.Tratamientos).NewRow(), CapaDatos.DsComandas.Comandas_TratamientosRow)
             zDatos.CopiaDataRow(tratNuevo, tratOrigen)
-            tratNuevo.Tipo = mhb.Tipo
-            tratNuevo.Salon_Barra = mhb.Salon_Barra
-            tratNuevo.Numero_Referencia = mhb.Numero_Referencia
-            tratNuevo.Terminal = mhb.Terminal
+            tratNuevo.Tipo = Cabecera.Tipo
+            tratNuevo.Salon_Barra = Cabecera.Salon_Barra
+            tratNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            tratNuevo.Terminal = Cabecera.Terminal
             tratNuevo.Linea_Comanda = nuevaLinea.Linea
             tratNuevo.Linea = MyBase.Lineas_MaximoValorEntero(Tabla.Tratamientos, "Linea") + 1
             Lin(Tabla.Tratamientos).Rows.Add(tratNuevo)
@@ -752,10 +821,10 @@ Partial Public Class Order2
          For Each loteOrigen As CapaDatos.DsComandas.Comandas_LotesNSerieRow In ComandaOrigen.Lin(Tabla.LotesNSerie).Select("Linea = " & LineaComanda.Linea)
             Dim loteNuevo As CapaDatos.DsComandas.Comandas_LotesNSerieRow = DirectCast(Lin(Tabla.LotesNSerie).NewRow(), CapaDatos.DsComandas.Comandas_LotesNSerieRow)
             zDatos.CopiaDataRow(loteNuevo, loteOrigen)
-            loteNuevo.Tipo = mhb.Tipo
-            loteNuevo.Salon_Barra = mhb.Salon_Barra
-            loteNuevo.Numero_Referencia = mhb.Numero_Referencia
-            loteNuevo.Terminal = mhb.Terminal
+            loteNuevo.Tipo = Cabecera.Tipo
+            loteNuevo.Salon_Barra = Cabecera.Salon_Barra
+            loteNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            loteNuevo.Terminal = Cabecera.Terminal
             loteNuevo.Linea = nuevaLinea.Linea
             ' Lots take a new Sublinea; their Linea holds the parent line.
             loteNuevo.Sublinea = MyBase.Lineas_MaximoValorEntero(Tabla.LotesNSerie, "Sublinea") + 1
@@ -766,10 +835,10 @@ Partial Public Class Order2
          For Each packOrigen As CapaDatos.DsComandas.Comandas_PacksRow In ComandaOrigen.Lin(Tabla.Packs).Select("Linea_Comanda = " & LineaComanda.Linea)
             Dim packNuevo As CapaDatos.DsComandas.Comandas_PacksRow = DirectCast(Lin(Tabla.Packs).NewRow(), CapaDatos.DsComandas.Comandas_PacksRow)
             zDatos.CopiaDataRow(packNuevo, packOrigen)
-            packNuevo.Tipo = mhb.Tipo
-            packNuevo.Salon_Barra = mhb.Salon_Barra
-            packNuevo.Numero_Referencia = mhb.Numero_Referencia
-            packNuevo.Terminal = mhb.Terminal
+            packNuevo.Tipo = Cabecera.Tipo
+            packNuevo.Salon_Barra = Cabecera.Salon_Barra
+            packNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            packNuevo.Terminal = Cabecera.Terminal
             packNuevo.Linea_Comanda = nuevaLinea.Linea
             packNuevo.Linea = MyBase.Lineas_MaximoValorEntero(Tabla.Packs, "Linea") + 1
             Lin(Tabla.Packs).Rows.Add(packNuevo)
@@ -779,15 +848,15 @@ Partial Public Class Order2
          For Each supOrigen As CapaDatos.DsComandas.Comandas_SuplementosRow In ComandaOrigen.Lin(Tabla.Suplementos).Select("Linea_Comandas = " & LineaComanda.Linea)
             Dim supNuevo As CapaDatos.DsComandas.Comandas_SuplementosRow = DirectCast(Lin(Tabla.Suplementos).NewRow(), CapaDatos.DsComandas.Comandas_SuplementosRow)
             zDatos.CopiaDataRow(supNuevo, supOrigen)
-            supNuevo.Tipo = mhb.Tipo
-            supNuevo.Salon_Barra = mhb.Salon_Barra
-            supNuevo.Numero_Referencia = mhb.Numero_Referencia
-            supNuevo.Terminal = mhb.Terminal
+            supNuevo.Tipo = Cabecera.Tipo
+            supNuevo.Salon_Barra = Cabecera.Salon_Barra
+            supNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            supNuevo.Terminal = Cabecera.Terminal
             supNuevo.Linea_Comandas = nuevaLinea.Linea
             supNuevo.Linea = MyBase.Lineas_MaximoValorEntero(Tabla.Suplementos) + 1
 
             If LineaComanda.Tipo <> 1 Then
-               If IvaIncluidoOriginal <> mhb.IVA_Incluido Then
+               If IvaIncluidoOriginal <> Cabecera.IVA_Incluido Then
                   If IvaIncluidoOriginal Then
                      supNuevo.Precio = zDecimales.FPrecio(supNuevo.Precio / (1 + supOrigen.IVA / 100))
                      supNuevo.Precio_Sin_Invita = zDecimales.FPrecio(supNuevo.Precio_Sin_Invita / (1 + supOrigen.IVA / 100))
@@ -810,10 +879,10 @@ Partial Public Class Order2
             For Each comOrigen As CapaDatos.DsComandas.Comandas_ComentariosRow In ComandaOrigen.Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '{1}' AND Linea_Desglose = '{2}'", LineaComanda.Linea, 3, supNuevo.Linea))
                Dim comNuevo As CapaDatos.DsComandas.Comandas_ComentariosRow = DirectCast(Lin(Tabla.Comentarios).NewRow(), CapaDatos.DsComandas.Comandas_ComentariosRow)
                zDatos.CopiaDataRow(comNuevo, comOrigen)
-               comNuevo.Tipo = mhb.Tipo
-               comNuevo.Salon_Barra = mhb.Salon_Barra
-               comNuevo.Numero_Referencia = mhb.Numero_Referencia
-               comNuevo.Terminal = mhb.Terminal
+               comNuevo.Tipo = Cabecera.Tipo
+               comNuevo.Salon_Barra = Cabecera.Salon_Barra
+               comNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+               comNuevo.Terminal = Cabecera.Terminal
                comNuevo.Linea_Comandas = nuevaLinea.Linea
                ' Supplement comments carry Tipo_Desglose 3 and point at the new supplement number
                ' through Linea_Desglose.
@@ -1063,12 +1132,12 @@ Partial Public Class Order2
 
       ' Nothing happens when the order is already in the requested mode, so repeated calls with
       ' the same value do not convert twice.
-      If mhb.IVA_Incluido <> precio_Con_Iva Then
+      If Cabecera.IVA_Incluido <> precio_Con_Iva Then
 
          ' Captured before IVA_Incluido changes and before any price is converted.
-         sum_Cabe = mhb.Total_Comanda
+         sum_Cabe = Cabecera.Total_Comanda
 
-         mhb.IVA_Incluido = precio_Con_Iva
+         Cabecera.IVA_Incluido = precio_Con_Iva
 
          For Each drow1 As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
 
@@ -1156,12 +1225,12 @@ Partial Public Class Order2
 
          ' Only fixed-amount surcharges and discounts are converted; a percentage applies to the
          ' new prices unchanged.
-         If Not mhb.Recargo_De_Pct Then
-            mhb.Recargo_Total = zRutinas.IvaCambiarIncluidoAnyadido(mhb.Recargo_Total, ivaActual, precio_Con_Iva)
+         If Not Cabecera.Recargo_De_Pct Then
+            Cabecera.Recargo_Total = zRutinas.IvaCambiarIncluidoAnyadido(Cabecera.Recargo_Total, ivaActual, precio_Con_Iva)
          End If
 
-         If Not mhb.Dto_De_Pct Then
-            mhb.Dto_Total = zRutinas.IvaCambiarIncluidoAnyadido(mhb.Dto_Total, ivaActual, precio_Con_Iva)
+         If Not Cabecera.Dto_De_Pct Then
+            Cabecera.Dto_Total = zRutinas.IvaCambiarIncluidoAnyadido(Cabecera.Dto_Total, ivaActual, precio_Con_Iva)
          End If
 
          ' Recomputed from the converted rows before the difference is measured.
@@ -1171,7 +1240,7 @@ Partial Public Class Order2
          ' sum_Cabe holds Total_Comanda from before the switch. Any difference left after the
          ' recalculation comes from rounding each converted price, and it is pushed back into a
          ' single line below. Example: 30.00 before and 29.99 after gives difTotal 0.01.
-         difTotal = sum_Cabe - mhb.Total_Comanda
+         difTotal = sum_Cabe - Cabecera.Total_Comanda
 
          'Repartir la diferencia entre las líneas
 
@@ -1263,13 +1332,13 @@ Partial Public Class Order2
             Return False
          End If
 
-         If Not otra.mhl.mws(otra.mhb) Then
+         If Not otra.mhl.mws(otra.Cabecera) Then
             mensaje = Traducs.Traducs.Traduc(6603)
             Return False
          End If
 
-         If otra.mhb.Personal <> mhb.Personal Then
-            If otra.mhb.Personal Then
+         If otra.Cabecera.Personal <> Cabecera.Personal Then
+            If otra.Cabecera.Personal Then
                mensaje = Traducs.Traducs.Traduc(6604)
             Else
                mensaje = Traducs.Traducs.Traduc(6605)
@@ -1278,8 +1347,8 @@ Partial Public Class Order2
          End If
 
          ' Regalo on either side blocks the merge, while Personal only has to match.
-         If otra.mhb.Regalo OrElse mhb.Regalo Then
-            If otra.mhb.Regalo Then
+         If otra.Cabecera.Regalo OrElse Cabecera.Regalo Then
+            If otra.Cabecera.Regalo Then
                mensaje = Traducs.Traducs.Traduc(6606)
             Else
                mensaje = Traducs.Traducs.Traduc(6607)
@@ -1292,10 +1361,10 @@ Partial Public Class Order2
          For Each lineaOrigen As CapaDatos.DsComandas.Comandas_LineasRow In otra.Lin(Tabla.Lineas).Select
             Dim lineaNueva As CapaDatos.DsComandas.Comandas_LineasRow = DirectCast(Lin(Tabla.Lineas).NewRow(), CapaDatos.DsComandas.Comandas_LineasRow)
             zDatos.CopiaDataRow(lineaNueva, lineaOrigen)
-            lineaNueva.Tipo = mhb.Tipo
-            lineaNueva.Salon_Barra = mhb.Salon_Barra
-            lineaNueva.Numero_Referencia = mhb.Numero_Referencia
-            lineaNueva.Terminal = mhb.Terminal
+            lineaNueva.Tipo = Cabecera.Tipo
+            lineaNueva.Salon_Barra = Cabecera.Salon_Barra
+            lineaNueva.Numero_Referencia = Cabecera.Numero_Referencia
+            lineaNueva.Terminal = Cabecera.Terminal
             lineaNueva.Linea += desplazamiento
             Lin(Tabla.Lineas).Rows.Add(lineaNueva)
          Next
@@ -1303,10 +1372,10 @@ Partial Public Class Order2
          For Each comOrigen As CapaDatos.DsComandas.Comandas_ComentariosRow In otra.Lin(Tabla.Comentarios).Select
             Dim comNuevo As CapaDatos.DsComandas.Comandas_ComentariosRow = DirectCast(Lin(Tabla.Comentarios).NewRow(), CapaDatos.DsComandas.Comandas_ComentariosRow)
             zDatos.CopiaDataRow(comNuevo, comOrigen)
-            comNuevo.Tipo = mhb.Tipo
-            comNuevo.Salon_Barra = mhb.Salon_Barra
-            comNuevo.Numero_Referencia = mhb.Numero_Referencia
-            comNuevo.Terminal = mhb.Terminal
+            comNuevo.Tipo = Cabecera.Tipo
+            comNuevo.Salon_Barra = Cabecera.Salon_Barra
+            comNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            comNuevo.Terminal = Cabecera.Terminal
             ' Child rows keep their own numbers; only their reference to the parent line is
             ' shifted.
             comNuevo.Linea_Comandas += desplazamiento
@@ -1316,10 +1385,10 @@ Partial Public Class Order2
          For Each menuOrigen As CapaDatos.DsComandas.Comandas_MenusRow In otra.Lin(Tabla.Menus).Select
             Dim menuNuevo As CapaDatos.DsComandas.Comandas_MenusRow = DirectCast(Lin(Tabla.Menus).NewRow(), CapaDatos.DsComandas.Comandas_MenusRow)
             zDatos.CopiaDataRow(menuNuevo, menuOrigen)
-            menuNuevo.Tipo = mhb.Tipo
-            menuNuevo.Salon_Barra = mhb.Salon_Barra
-            menuNuevo.Numero_Referencia = mhb.Numero_Referencia
-            menuNuevo.Terminal = mhb.Terminal
+            menuNuevo.Tipo = Cabecera.Tipo
+            menuNuevo.Salon_Barra = Cabecera.Salon_Barra
+            menuNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            menuNuevo.Terminal = Cabecera.Terminal
             menuNuevo.Linea_Comanda += desplazamiento
             Lin(Tabla.Menus).Rows.Add(menuNuevo)
          Next
@@ -1327,10 +1396,10 @@ Partial Public Class Order2
          For Each supOrigen As CapaDatos.DsComandas.Comandas_SuplementosRow In otra.Lin(Tabla.Suplementos).Select
             Dim supNuevo As CapaDatos.DsComandas.Comandas_SuplementosRow = DirectCast(Lin(Tabla.Suplementos).NewRow(), CapaDatos.DsComandas.Comandas_SuplementosRow)
             zDatos.CopiaDataRow(supNuevo, supOrigen)
-            supNuevo.Tipo = mhb.Tipo
-            supNuevo.Salon_Barra = mhb.Salon_Barra
-            supNuevo.Numero_Referencia = mhb.Numero_Referencia
-            supNuevo.Terminal = mhb.Terminal
+            supNuevo.Tipo = Cabecera.Tipo
+            supNuevo.Salon_Barra = Cabecera.Salon_Barra
+            supNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            supNuevo.Terminal = Cabecera.Terminal
             supNuevo.Linea_Comandas += desplazamiento
             Lin(Tabla.Suplementos).Rows.Add(supNuevo)
          Next
@@ -1338,10 +1407,10 @@ Partial Public Class Order2
          For Each fastOrigen As CapaDatos.DsComandas.Comandas_FastfoodRow In otra.Lin(Tabla.Fastfood).Select
             Dim fastNuevo As CapaDatos.DsComandas.Comandas_FastfoodRow = DirectCast(Lin(Tabla.Fastfood).NewRow(), CapaDatos.DsComandas.Comandas_FastfoodRow)
             zDatos.CopiaDataRow(fastNuevo, fastOrigen)
-            fastNuevo.Tipo = mhb.Tipo
-            fastNuevo.Salon_Barra = mhb.Salon_Barra
-            fastNuevo.Numero_Referencia = mhb.Numero_Referencia
-            fastNuevo.Terminal = mhb.Terminal
+            fastNuevo.Tipo = Cabecera.Tipo
+            fastNuevo.Salon_Barra = Cabecera.Salon_Barra
+            fastNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            fastNuevo.Terminal = Cabecera.Terminal
             fastNuevo.Linea_Comanda += desplazamiento
             Lin(Tabla.Fastfood).Rows.Add(fastNuevo)
          Next
@@ -1349,10 +1418,10 @@ Partial Public Class Order2
          For Each tratOrigen As CapaDatos.DsComandas.Comandas_TratamientosRow In otra.Lin(Tabla.Tratamientos).Select
             Dim tratNuevo As CapaDatos.DsComandas.Comandas_TratamientosRow = DirectCast(Lin(Tabla.Tratamientos).NewRow(), CapaDatos.DsComandas.Comandas_TratamientosRow)
             zDatos.CopiaDataRow(tratNuevo, tratOrigen)
-            tratNuevo.Tipo = mhb.Tipo
-            tratNuevo.Salon_Barra = mhb.Salon_Barra
-            tratNuevo.Numero_Referencia = mhb.Numero_Referencia
-            tratNuevo.Terminal = mhb.Terminal
+            tratNuevo.Tipo = Cabecera.Tipo
+            tratNuevo.Salon_Barra = Cabecera.Salon_Barra
+            tratNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            tratNuevo.Terminal = Cabecera.Terminal
             tratNuevo.Linea_Comanda += desplazamiento
             Lin(Tabla.Tratamientos).Rows.Add(tratNuevo)
          Next
@@ -1360,10 +1429,10 @@ Partial Public Class Order2
          For Each loteOrigen As CapaDatos.DsComandas.Comandas_LotesNSerieRow In otra.Lin(Tabla.LotesNSerie).Select
             Dim loteNuevo As CapaDatos.DsComandas.Comandas_LotesNSerieRow = DirectCast(Lin(Tabla.LotesNSerie).NewRow(), CapaDatos.DsComandas.Comandas_LotesNSerieRow)
             zDatos.CopiaDataRow(loteNuevo, loteOrigen)
-            loteNuevo.Tipo = mhb.Tipo
-            loteNuevo.Salon_Barra = mhb.Salon_Barra
-            loteNuevo.Numero_Referencia = mhb.Numero_Referencia
-            loteNuevo.Terminal = mhb.Terminal
+            loteNuevo.Tipo = Cabecera.Tipo
+            loteNuevo.Salon_Barra = Cabecera.Salon_Barra
+            loteNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            loteNuevo.Terminal = Cabecera.Terminal
             loteNuevo.Linea += desplazamiento
             Lin(Tabla.LotesNSerie).Rows.Add(loteNuevo)
          Next
@@ -1371,10 +1440,10 @@ Partial Public Class Order2
          For Each packOrigen As CapaDatos.DsComandas.Comandas_PacksRow In otra.Lin(Tabla.Packs).Select
             Dim packNuevo As CapaDatos.DsComandas.Comandas_PacksRow = DirectCast(Lin(Tabla.Packs).NewRow(), CapaDatos.DsComandas.Comandas_PacksRow)
             zDatos.CopiaDataRow(packNuevo, packOrigen)
-            packNuevo.Tipo = mhb.Tipo
-            packNuevo.Salon_Barra = mhb.Salon_Barra
-            packNuevo.Numero_Referencia = mhb.Numero_Referencia
-            packNuevo.Terminal = mhb.Terminal
+            packNuevo.Tipo = Cabecera.Tipo
+            packNuevo.Salon_Barra = Cabecera.Salon_Barra
+            packNuevo.Numero_Referencia = Cabecera.Numero_Referencia
+            packNuevo.Terminal = Cabecera.Terminal
             packNuevo.Linea_Comanda += desplazamiento
             Lin(Tabla.Packs).Rows.Add(packNuevo)
          Next
@@ -1401,13 +1470,13 @@ Partial Public Class Order2
       Dim desglose As New CapaDatos.DsDesgloseComanda()
 
       Dim cabecera As CapaDatos.DsDesgloseComanda.CabeceraRow = desglose.Cabecera.NewCabeceraRow()
-      cabecera.Tipo = mhb.Tipo
-      cabecera.Salon_Barra = mhb.Salon_Barra
-      cabecera.Numero_Referencia = mhb.Numero_Referencia
-      cabecera.Recargo = mhb.Recargo_Total
-      cabecera.Descuento = mhb.Dto_Total
-      cabecera.Propina = mhb.Propina
-      cabecera.Total = mhb.Total_Con_Propina
+      cabecera.Tipo = Cabecera.Tipo
+      cabecera.Salon_Barra = Cabecera.Salon_Barra
+      cabecera.Numero_Referencia = Cabecera.Numero_Referencia
+      cabecera.Recargo = Cabecera.Recargo_Total
+      cabecera.Descuento = Cabecera.Dto_Total
+      cabecera.Propina = Cabecera.Propina
+      cabecera.Total = Cabecera.Total_Con_Propina
       desglose.Cabecera.AddCabeceraRow(cabecera)
 
       For Each linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
@@ -1667,131 +1736,131 @@ Partial Public Class Order2
       Dim comanda As New Order2(True, True, True, True, True, True, True, True, True)
       comanda.mqf()
 
-      comanda.mhb.Tipo = 3
-      comanda.mhb.Salon_Barra = 0
-      comanda.mhb.Numero_Referencia = 0
-      comanda.mhb.Terminal = terminal
-      comanda.mhb.Fecha = fecha
-      comanda.mhb.Turno = turno
+      comanda.Cabecera.Tipo = 3
+      comanda.Cabecera.Salon_Barra = 0
+      comanda.Cabecera.Numero_Referencia = 0
+      comanda.Cabecera.Terminal = terminal
+      comanda.Cabecera.Fecha = fecha
+      comanda.Cabecera.Turno = turno
 
       Dim ahora As DateTime = DateTime.Now
       ' The date comes from fecha and the time of day from the current clock.
-      comanda.mhb.Hora_Apertura = New DateTime(fecha.Year, fecha.Month, fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
+      comanda.Cabecera.Hora_Apertura = New DateTime(fecha.Year, fecha.Month, fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
 
-      comanda.mhb.Empleado_Apertura = 0
-      comanda.mhb.Empleado_Ultimo = 0
-      comanda.mhb.Repartidor = 0
-      comanda.mhb.Comensales = 0
+      comanda.Cabecera.Empleado_Apertura = 0
+      comanda.Cabecera.Empleado_Ultimo = 0
+      comanda.Cabecera.Repartidor = 0
+      comanda.Cabecera.Comensales = 0
 
-      comanda.mhb.Codigo_Cliente = documento.guc.Codigo_Cliente
-      comanda.mhb.Codigo_Cliente_SD = 0
-      comanda.mhb.Codigo_Cliente_Pago = documento.guc.Codigo_Cliente_Pago
-      comanda.mhb.Nombre_Cliente = documento.guc.Nombre_Cliente
-      comanda.mhb.Nombre_Fiscal_Largo = documento.guc.Nombre_Fiscal_Largo
-      comanda.mhb.Codigo_Cliente_Jalterix = documento.guc.Codigo_Cliente_Jalterix
-      comanda.mhb.SubCliente = documento.guc.SubCliente
-      comanda.mhb.Nombre_SubCliente = documento.guc.Nombre_SubCliente
-      comanda.mhb.Codigo_Zona = documento.guc.Codigo_Zona
-      comanda.mhb.Codigo_Calle_Entrega = documento.guc.Codigo_Calle_Cliente
-      comanda.mhb.Direccion_Entrega = documento.guc.Direccion_Cliente
-      comanda.mhb.Numero_Puerta_Entrega = documento.guc.Numero_Puerta_Cliente
-      comanda.mhb.CP_Cliente = documento.guc.CP_Cliente
-      comanda.mhb.Poblacion_Cliente = documento.guc.Poblacion_Cliente
-      comanda.mhb.Tel_Fijo_Cliente = documento.guc.Tel_Fijo_Envio
-      comanda.mhb.Tel_Movil_Cliente = documento.guc.Tel_Movil_Envio
-      comanda.mhb.TipoDocumento_Cliente = documento.guc.TipoDocumento_Cliente
-      comanda.mhb.PaisResidencia_Cliente = documento.guc.PaisResidencia_Cliente
-      comanda.mhb.CIF_Cliente = documento.guc.CIF_Cliente
-      comanda.mhb.Email_Cliente = documento.guc.Email_Cliente
-      comanda.mhb.Provincia_Cliente = documento.guc.Provincia_Cliente
-      comanda.mhb.Pais_Cliente = documento.guc.Pais_Cliente
+      comanda.Cabecera.Codigo_Cliente = documento.Cabecera.Codigo_Cliente
+      comanda.Cabecera.Codigo_Cliente_SD = 0
+      comanda.Cabecera.Codigo_Cliente_Pago = documento.Cabecera.Codigo_Cliente_Pago
+      comanda.Cabecera.Nombre_Cliente = documento.Cabecera.Nombre_Cliente
+      comanda.Cabecera.Nombre_Fiscal_Largo = documento.Cabecera.Nombre_Fiscal_Largo
+      comanda.Cabecera.Codigo_Cliente_Jalterix = documento.Cabecera.Codigo_Cliente_Jalterix
+      comanda.Cabecera.SubCliente = documento.Cabecera.SubCliente
+      comanda.Cabecera.Nombre_SubCliente = documento.Cabecera.Nombre_SubCliente
+      comanda.Cabecera.Codigo_Zona = documento.Cabecera.Codigo_Zona
+      comanda.Cabecera.Codigo_Calle_Entrega = documento.Cabecera.Codigo_Calle_Cliente
+      comanda.Cabecera.Direccion_Entrega = documento.Cabecera.Direccion_Cliente
+      comanda.Cabecera.Numero_Puerta_Entrega = documento.Cabecera.Numero_Puerta_Cliente
+      comanda.Cabecera.CP_Cliente = documento.Cabecera.CP_Cliente
+      comanda.Cabecera.Poblacion_Cliente = documento.Cabecera.Poblacion_Cliente
+      comanda.Cabecera.Tel_Fijo_Cliente = documento.Cabecera.Tel_Fijo_Envio
+      comanda.Cabecera.Tel_Movil_Cliente = documento.Cabecera.Tel_Movil_Envio
+      comanda.Cabecera.TipoDocumento_Cliente = documento.Cabecera.TipoDocumento_Cliente
+      comanda.Cabecera.PaisResidencia_Cliente = documento.Cabecera.PaisResidencia_Cliente
+      comanda.Cabecera.CIF_Cliente = documento.Cabecera.CIF_Cliente
+      comanda.Cabecera.Email_Cliente = documento.Cabecera.Email_Cliente
+      comanda.Cabecera.Provincia_Cliente = documento.Cabecera.Provincia_Cliente
+      comanda.Cabecera.Pais_Cliente = documento.Cabecera.Pais_Cliente
 
-      comanda.mhb.Mesa = 0
-      comanda.mhb.Referencia_Tickets_Aparcados = 0
-      comanda.mhb.Numero_Ticket_Aparcado = 0
-      comanda.mhb.Taburete = 0
-      comanda.mhb.Comentario_Ticket_Aparcado = ""
+      comanda.Cabecera.Mesa = 0
+      comanda.Cabecera.Referencia_Tickets_Aparcados = 0
+      comanda.Cabecera.Numero_Ticket_Aparcado = 0
+      comanda.Cabecera.Taburete = 0
+      comanda.Cabecera.Comentario_Ticket_Aparcado = ""
 
       ' Percentages are negated as well as amounts.
-      comanda.mhb.Total_Lineas = -1 * documento.guc.Total_Lineas
-      comanda.mhb.Recargo_Pct = -1 * documento.guc.Recargo_Pct
-      comanda.mhb.Recargo_Base = -1 * documento.guc.Recargo_Base
-      comanda.mhb.Recargo_Total = -1 * documento.guc.Recargo_Importe
+      comanda.Cabecera.Total_Lineas = -1 * documento.Cabecera.Total_Lineas
+      comanda.Cabecera.Recargo_Pct = -1 * documento.Cabecera.Recargo_Pct
+      comanda.Cabecera.Recargo_Base = -1 * documento.Cabecera.Recargo_Base
+      comanda.Cabecera.Recargo_Total = -1 * documento.Cabecera.Recargo_Importe
       ' Surcharge and discount are stored as fixed amounts, so moh would convert them.
-      comanda.mhb.Recargo_De_Pct = False
-      comanda.mhb.Dto_Pct = -1 * documento.guc.Dto_Pct
-      comanda.mhb.Dto_Base = -1 * documento.guc.Dto_Base
-      comanda.mhb.Dto_Total = -1 * documento.guc.Dto_Importe
-      comanda.mhb.Dto_De_Pct = False
+      comanda.Cabecera.Recargo_De_Pct = False
+      comanda.Cabecera.Dto_Pct = -1 * documento.Cabecera.Dto_Pct
+      comanda.Cabecera.Dto_Base = -1 * documento.Cabecera.Dto_Base
+      comanda.Cabecera.Dto_Total = -1 * documento.Cabecera.Dto_Importe
+      comanda.Cabecera.Dto_De_Pct = False
 
-      comanda.mhb.Base1 = -1 * documento.guc.Base1
-      comanda.mhb.Base2 = -1 * documento.guc.Base2
-      comanda.mhb.Base3 = -1 * documento.guc.Base3
-      comanda.mhb.Base4 = -1 * documento.guc.Base4
-      comanda.mhb.Base5 = -1 * documento.guc.Base5
+      comanda.Cabecera.Base1 = -1 * documento.Cabecera.Base1
+      comanda.Cabecera.Base2 = -1 * documento.Cabecera.Base2
+      comanda.Cabecera.Base3 = -1 * documento.Cabecera.Base3
+      comanda.Cabecera.Base4 = -1 * documento.Cabecera.Base4
+      comanda.Cabecera.Base5 = -1 * documento.Cabecera.Base5
 
-      comanda.mhb.Codigo_IVA1 = documento.guc.Codigo_IVA1
-      comanda.mhb.Codigo_IVA2 = documento.guc.Codigo_IVA2
-      comanda.mhb.Codigo_IVA3 = documento.guc.Codigo_IVA3
-      comanda.mhb.Codigo_IVA4 = documento.guc.Codigo_IVA4
-      comanda.mhb.Codigo_IVA5 = documento.guc.Codigo_IVA5
+      comanda.Cabecera.Codigo_IVA1 = documento.Cabecera.Codigo_IVA1
+      comanda.Cabecera.Codigo_IVA2 = documento.Cabecera.Codigo_IVA2
+      comanda.Cabecera.Codigo_IVA3 = documento.Cabecera.Codigo_IVA3
+      comanda.Cabecera.Codigo_IVA4 = documento.Cabecera.Codigo_IVA4
+      comanda.Cabecera.Codigo_IVA5 = documento.Cabecera.Codigo_IVA5
 
-      comanda.mhb.IVA1 = documento.guc.IVA1
-      comanda.mhb.IVA2 = documento.guc.IVA2
-      comanda.mhb.IVA3 = documento.guc.IVA3
-      comanda.mhb.IVA4 = documento.guc.IVA4
-      comanda.mhb.IVA5 = documento.guc.IVA5
+      comanda.Cabecera.IVA1 = documento.Cabecera.IVA1
+      comanda.Cabecera.IVA2 = documento.Cabecera.IVA2
+      comanda.Cabecera.IVA3 = documento.Cabecera.IVA3
+      comanda.Cabecera.IVA4 = documento.Cabecera.IVA4
+      comanda.Cabecera.IVA5 = documento.Cabecera.IVA5
 
-      comanda.mhb.Importe_IVA1 = -1 * documento.guc.Importe_IVA1
-      comanda.mhb.Importe_IVA2 = -1 * documento.guc.Importe_IVA2
-      comanda.mhb.Importe_IVA3 = -1 * documento.guc.Importe_IVA3
-      comanda.mhb.Importe_IVA4 = -1 * documento.guc.Importe_IVA4
-      comanda.mhb.Importe_IVA5 = -1 * documento.guc.Importe_IVA5
+      comanda.Cabecera.Importe_IVA1 = -1 * documento.Cabecera.Importe_IVA1
+      comanda.Cabecera.Importe_IVA2 = -1 * documento.Cabecera.Importe_IVA2
+      comanda.Cabecera.Importe_IVA3 = -1 * documento.Cabecera.Importe_IVA3
+      comanda.Cabecera.Importe_IVA4 = -1 * documento.Cabecera.Importe_IVA4
+      comanda.Cabecera.Importe_IVA5 = -1 * documento.Cabecera.Importe_IVA5
 
-      comanda.mhb.Total_Comanda = -1 * documento.guc.Total_Documento
-      comanda.mhb.Propina = -1 * documento.guc.Propina
-      comanda.mhb.Total_Con_Propina = -1 * documento.guc.Total_Con_Propina
-      comanda.mhb.IVA_Incluido = documento.guc.IVA_Incluido
+      comanda.Cabecera.Total_Comanda = -1 * documento.Cabecera.Total_Documento
+      comanda.Cabecera.Propina = -1 * documento.Cabecera.Propina
+      comanda.Cabecera.Total_Con_Propina = -1 * documento.Cabecera.Total_Con_Propina
+      comanda.Cabecera.IVA_Incluido = documento.Cabecera.IVA_Incluido
 
-      comanda.mhb.Num_Comanda_Cocina = 0
-      comanda.mhb.Puntos_Obtenidos = 0
-      comanda.mhb.Puntos_Regalo = 0
-      comanda.mhb.Total_Bultos = -1 * documento.guc.Numero_Articulos
-      comanda.mhb.Tipo_Slip = 0
-      comanda.mhb.Numero_Slip = 0
-      comanda.mhb.Numero_Saltos_Slip = 0
-      comanda.mhb.Comprobante_Emitido = False
-      comanda.mhb.Personal = documento.guc.Personal
-      comanda.mhb.Regalo = documento.guc.Regalo
-      comanda.mhb.Tipo_Vip = 0
-      comanda.mhb.Nota_Cabecera1 = ""
-      comanda.mhb.Nota_Cabecera2 = ""
-      comanda.mhb.Nota_Cabecera3 = ""
-      comanda.mhb.Labware = False
-      comanda.mhb.Inet_Ticket = 0
-      comanda.mhb.Inet_Clave = ""
-      comanda.mhb.Inet_Minutos = 0
-      comanda.mhb.Inet_Usuario = ""
-      comanda.mhb.ImporteACobrarEnPuntos_SDO = 0
-      comanda.mhb.SuTurno = documento.guc.SuTurno
-      comanda.mhb.Jalsavelnda = False
-      comanda.mhb.Weblink = 0
-      comanda.mhb.Num_Impresiones = 0
-      comanda.mhb.QueHacerConDescuento = 0
-      comanda.mhb.Tipo_Precio_Comanda = 0
-      comanda.mhb.NumeroReferenciaAnulaciones = SettingsHeaderValidator.blic()
-      comanda.mhb.Tipo_Comanda_Weblink = 0
-      comanda.mhb.IdWeblink = documento.guc.IdWeblink
-      comanda.mhb.IdMarketplace = documento.guc.IdMarketplace
-      comanda.mhb.Market = documento.guc.Market
-      comanda.mhb.MarketName = documento.guc.MarketName
-      comanda.mhb.HoraPreparacion = zSQL.FechaMinima
-      comanda.mhb.HoraEjecucion = zSQL.FechaMinima
-      comanda.mhb.Estado = 1
-      comanda.mhb.CodigoInformativo = documento.guc.CodigoInformativo
-      comanda.mhb.ComandaFacturada_Weblink = False
+      comanda.Cabecera.Num_Comanda_Cocina = 0
+      comanda.Cabecera.Puntos_Obtenidos = 0
+      comanda.Cabecera.Puntos_Regalo = 0
+      comanda.Cabecera.Total_Bultos = -1 * documento.Cabecera.Numero_Articulos
+      comanda.Cabecera.Tipo_Slip = 0
+      comanda.Cabecera.Numero_Slip = 0
+      comanda.Cabecera.Numero_Saltos_Slip = 0
+      comanda.Cabecera.Comprobante_Emitido = False
+      comanda.Cabecera.Personal = documento.Cabecera.Personal
+      comanda.Cabecera.Regalo = documento.Cabecera.Regalo
+      comanda.Cabecera.Tipo_Vip = 0
+      comanda.Cabecera.Nota_Cabecera1 = ""
+      comanda.Cabecera.Nota_Cabecera2 = ""
+      comanda.Cabecera.Nota_Cabecera3 = ""
+      comanda.Cabecera.Labware = False
+      comanda.Cabecera.Inet_Ticket = 0
+      comanda.Cabecera.Inet_Clave = ""
+      comanda.Cabecera.Inet_Minutos = 0
+      comanda.Cabecera.Inet_Usuario = ""
+      comanda.Cabecera.ImporteACobrarEnPuntos_SDO = 0
+      comanda.Cabecera.SuTurno = documento.Cabecera.SuTurno
+      comanda.Cabecera.Jalsavelnda = False
+      comanda.Cabecera.Weblink = 0
+      comanda.Cabecera.Num_Impresiones = 0
+      comanda.Cabecera.QueHacerConDescuento = 0
+      comanda.Cabecera.Tipo_Precio_Comanda = 0
+      comanda.Cabecera.NumeroReferenciaAnulaciones = SettingsHeaderValidator.blic()
+      comanda.Cabecera.Tipo_Comanda_Weblink = 0
+      comanda.Cabecera.IdWeblink = documento.Cabecera.IdWeblink
+      comanda.Cabecera.IdMarketplace = documento.Cabecera.IdMarketplace
+      comanda.Cabecera.Market = documento.Cabecera.Market
+      comanda.Cabecera.MarketName = documento.Cabecera.MarketName
+      comanda.Cabecera.HoraPreparacion = zSQL.FechaMinima
+      comanda.Cabecera.HoraEjecucion = zSQL.FechaMinima
+      comanda.Cabecera.Estado = 1
+      comanda.Cabecera.CodigoInformativo = documento.Cabecera.CodigoInformativo
+      comanda.Cabecera.ComandaFacturada_Weblink = False
 
-      If documento.guc.Tipo <> 4 Then
+      If documento.Cabecera.Tipo <> 4 Then
          AñadirLineasDevolucion(documento, comanda, tasas, tarifa)
       Else
          Dim albaranes As New Dictionary(Of Integer, String)
@@ -1843,10 +1912,10 @@ Partial Public Class Order2
 
          lineaNueva = DirectCast(comanda.Lin(Tabla.Lineas).NewRow(), CapaDatos.DsComandas.Comandas_LineasRow)
 
-         lineaNueva.Tipo = comanda.mhb.Tipo
-         lineaNueva.Salon_Barra = comanda.mhb.Salon_Barra
-         lineaNueva.Numero_Referencia = comanda.mhb.Numero_Referencia
-         lineaNueva.Terminal = comanda.mhb.Terminal
+         lineaNueva.Tipo = comanda.Cabecera.Tipo
+         lineaNueva.Salon_Barra = comanda.Cabecera.Salon_Barra
+         lineaNueva.Numero_Referencia = comanda.Cabecera.Numero_Referencia
+         lineaNueva.Terminal = comanda.Cabecera.Terminal
          ' The line row is added at the end of the iteration, so the next iteration's maximum
          ' includes it.
          lineaNueva.Linea = comanda.Lineas_MaximoValorEntero(Tabla.Lineas) + 1
@@ -1877,7 +1946,7 @@ Partial Public Class Order2
          lineaNueva.Empleado = lineaDoc.Empleado
 
          ahora = DateTime.Now
-         lineaNueva.Hora = New DateTime(comanda.mhb.Fecha.Year, comanda.mhb.Fecha.Month, comanda.mhb.Fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
+         lineaNueva.Hora = New DateTime(comanda.Cabecera.Fecha.Year, comanda.Cabecera.Fecha.Month, comanda.Cabecera.Fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
 
          lineaNueva.Invitacion = lineaDoc.Invitacion
          lineaNueva.Motivo_Invitacion = lineaDoc.Motivo_Invitacion
@@ -2238,27 +2307,27 @@ Partial Public Class Order2
    Public Sub mrv(documento As SalesDocumentBase, recalcularPrecios As Boolean, calcPerfil As ArticlePriceCalculator, calcTarifa As ArticlePriceCalculator, contexto As ArticleLineContext, tasas As PosTerminalConfig, tarifa As Decimal, fecha As DateTime)
 
       If documento.IsEnabled Then
-         mhb.Codigo_Cliente = documento.BaseAmount
-         mhb.Codigo_Cliente_Pago = documento.ManualTaxAmount
-         mhb.Codigo_Cliente_SD = 0
-         mhb.Nombre_Cliente = documento.CustomerCode
-         mhb.Nombre_Fiscal_Largo = documento.CustomerName
-         mhb.Codigo_Zona = documento.TaxAmount
-         mhb.Codigo_Calle_Entrega = documento.ChangeAmount
-         mhb.Direccion_Entrega = documento.CustomerAddress
-         mhb.Numero_Puerta_Entrega = documento.CustomerPostalCode
-         mhb.CP_Cliente = documento.CustomerCity
-         mhb.Poblacion_Cliente = documento.CustomerTaxId
-         mhb.Provincia_Cliente = documento.CustomerPhone
-         mhb.Pais_Cliente = documento.CustomerEmail
-         mhb.Tel_Fijo_Cliente = documento.SeriesCode
-         mhb.Tel_Movil_Cliente = documento.DocumentNumber
-         mhb.Email_Cliente = documento.OperatorCode
-         mhb.CIF_Cliente = documento.PaymentMethod
-         mhb.TipoDocumento_Cliente = documento.DiscountRate
-         mhb.PaisResidencia_Cliente = documento.PaymentTermDays
-         mhb.SubCliente = documento.NetAmount
-         mhb.Nombre_SubCliente = documento.NetCode
+         Cabecera.Codigo_Cliente = documento.BaseAmount
+         Cabecera.Codigo_Cliente_Pago = documento.ManualTaxAmount
+         Cabecera.Codigo_Cliente_SD = 0
+         Cabecera.Nombre_Cliente = documento.CustomerCode
+         Cabecera.Nombre_Fiscal_Largo = documento.CustomerName
+         Cabecera.Codigo_Zona = documento.TaxAmount
+         Cabecera.Codigo_Calle_Entrega = documento.ChangeAmount
+         Cabecera.Direccion_Entrega = documento.CustomerAddress
+         Cabecera.Numero_Puerta_Entrega = documento.CustomerPostalCode
+         Cabecera.CP_Cliente = documento.CustomerCity
+         Cabecera.Poblacion_Cliente = documento.CustomerTaxId
+         Cabecera.Provincia_Cliente = documento.CustomerPhone
+         Cabecera.Pais_Cliente = documento.CustomerEmail
+         Cabecera.Tel_Fijo_Cliente = documento.SeriesCode
+         Cabecera.Tel_Movil_Cliente = documento.DocumentNumber
+         Cabecera.Email_Cliente = documento.OperatorCode
+         Cabecera.CIF_Cliente = documento.PaymentMethod
+         Cabecera.TipoDocumento_Cliente = documento.DiscountRate
+         Cabecera.PaisResidencia_Cliente = documento.PaymentTermDays
+         Cabecera.SubCliente = documento.NetAmount
+         Cabecera.Nombre_SubCliente = documento.NetCode
 
          msb(documento.ManualAmount)
 
@@ -2376,133 +2445,133 @@ Partial Public Class Order2
       Dim comanda As New Order2(True, True, True, True, True, True, True, True, True)
       comanda.mqf()
 
-      comanda.mhb.Tipo = mhb.Tipo
-      comanda.mhb.Salon_Barra = mhb.Salon_Barra
-      comanda.mhb.Numero_Referencia = mhb.Numero_Referencia
-      comanda.mhb.Terminal = mhb.Terminal
-      comanda.mhb.Fecha = mhb.Fecha
-      comanda.mhb.Turno = mhb.Turno
+      comanda.Cabecera.Tipo = Cabecera.Tipo
+      comanda.Cabecera.Salon_Barra = Cabecera.Salon_Barra
+      comanda.Cabecera.Numero_Referencia = Cabecera.Numero_Referencia
+      comanda.Cabecera.Terminal = Cabecera.Terminal
+      comanda.Cabecera.Fecha = Cabecera.Fecha
+      comanda.Cabecera.Turno = Cabecera.Turno
 
       Dim ahora As DateTime = DateTime.Now
-      comanda.mhb.Hora_Apertura = New DateTime(comanda.mhb.Fecha.Year, comanda.mhb.Fecha.Month, comanda.mhb.Fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
+      comanda.Cabecera.Hora_Apertura = New DateTime(comanda.Cabecera.Fecha.Year, comanda.Cabecera.Fecha.Month, comanda.Cabecera.Fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
 
-      comanda.mhb.Empleado_Apertura = 0
-      comanda.mhb.Empleado_Ultimo = 0
-      comanda.mhb.Repartidor = documento.guc.Repartidor
-      comanda.mhb.Comensales = signo * documento.guc.Comensales
+      comanda.Cabecera.Empleado_Apertura = 0
+      comanda.Cabecera.Empleado_Ultimo = 0
+      comanda.Cabecera.Repartidor = documento.Cabecera.Repartidor
+      comanda.Cabecera.Comensales = signo * documento.Cabecera.Comensales
 
-      comanda.mhb.Codigo_Cliente = documento.guc.Codigo_Cliente
+      comanda.Cabecera.Codigo_Cliente = documento.Cabecera.Codigo_Cliente
       ' The customer code is copied here as well, while the refund path sets this field to 0.
-      comanda.mhb.Codigo_Cliente_SD = documento.guc.Codigo_Cliente
-      comanda.mhb.Codigo_Cliente_Pago = documento.guc.Codigo_Cliente_Pago
-      comanda.mhb.Nombre_Cliente = documento.guc.Nombre_Cliente
-      comanda.mhb.Nombre_Fiscal_Largo = documento.guc.Nombre_Fiscal_Largo
-      comanda.mhb.Codigo_Cliente_Jalterix = documento.guc.Codigo_Cliente_Jalterix
-      comanda.mhb.SubCliente = documento.guc.SubCliente
-      comanda.mhb.Nombre_SubCliente = documento.guc.Nombre_SubCliente
-      comanda.mhb.Codigo_Zona = documento.guc.Codigo_Zona
-      comanda.mhb.Codigo_Calle_Entrega = documento.guc.Codigo_Calle_Cliente
-      comanda.mhb.Direccion_Entrega = documento.guc.Direccion_Cliente
-      comanda.mhb.Numero_Puerta_Entrega = documento.guc.Numero_Puerta_Cliente
-      comanda.mhb.CP_Cliente = documento.guc.CP_Cliente
-      comanda.mhb.Poblacion_Cliente = documento.guc.Poblacion_Cliente
-      comanda.mhb.Provincia_Cliente = documento.guc.Provincia_Cliente
-      comanda.mhb.Pais_Cliente = documento.guc.Pais_Cliente
-      comanda.mhb.Tel_Fijo_Cliente = documento.guc.Tel_Fijo_Envio
-      comanda.mhb.Tel_Movil_Cliente = documento.guc.Tel_Movil_Envio
-      comanda.mhb.CIF_Cliente = documento.guc.CIF_Cliente
-      comanda.mhb.TipoDocumento_Cliente = documento.guc.TipoDocumento_Cliente
-      comanda.mhb.PaisResidencia_Cliente = documento.guc.PaisResidencia_Cliente
-      comanda.mhb.Email_Cliente = documento.guc.Email_Cliente
+      comanda.Cabecera.Codigo_Cliente_SD = documento.Cabecera.Codigo_Cliente
+      comanda.Cabecera.Codigo_Cliente_Pago = documento.Cabecera.Codigo_Cliente_Pago
+      comanda.Cabecera.Nombre_Cliente = documento.Cabecera.Nombre_Cliente
+      comanda.Cabecera.Nombre_Fiscal_Largo = documento.Cabecera.Nombre_Fiscal_Largo
+      comanda.Cabecera.Codigo_Cliente_Jalterix = documento.Cabecera.Codigo_Cliente_Jalterix
+      comanda.Cabecera.SubCliente = documento.Cabecera.SubCliente
+      comanda.Cabecera.Nombre_SubCliente = documento.Cabecera.Nombre_SubCliente
+      comanda.Cabecera.Codigo_Zona = documento.Cabecera.Codigo_Zona
+      comanda.Cabecera.Codigo_Calle_Entrega = documento.Cabecera.Codigo_Calle_Cliente
+      comanda.Cabecera.Direccion_Entrega = documento.Cabecera.Direccion_Cliente
+      comanda.Cabecera.Numero_Puerta_Entrega = documento.Cabecera.Numero_Puerta_Cliente
+      comanda.Cabecera.CP_Cliente = documento.Cabecera.CP_Cliente
+      comanda.Cabecera.Poblacion_Cliente = documento.Cabecera.Poblacion_Cliente
+      comanda.Cabecera.Provincia_Cliente = documento.Cabecera.Provincia_Cliente
+      comanda.Cabecera.Pais_Cliente = documento.Cabecera.Pais_Cliente
+      comanda.Cabecera.Tel_Fijo_Cliente = documento.Cabecera.Tel_Fijo_Envio
+      comanda.Cabecera.Tel_Movil_Cliente = documento.Cabecera.Tel_Movil_Envio
+      comanda.Cabecera.CIF_Cliente = documento.Cabecera.CIF_Cliente
+      comanda.Cabecera.TipoDocumento_Cliente = documento.Cabecera.TipoDocumento_Cliente
+      comanda.Cabecera.PaisResidencia_Cliente = documento.Cabecera.PaisResidencia_Cliente
+      comanda.Cabecera.Email_Cliente = documento.Cabecera.Email_Cliente
 
       ' Mesa is set only for Tipo 1, from this order's reference.
-      If comanda.mhb.Tipo = 1 Then
-         comanda.mhb.Mesa = mhb.Numero_Referencia
+      If comanda.Cabecera.Tipo = 1 Then
+         comanda.Cabecera.Mesa = Cabecera.Numero_Referencia
       End If
 
-      comanda.mhb.Referencia_Tickets_Aparcados = 0
-      comanda.mhb.Numero_Ticket_Aparcado = 0
-      comanda.mhb.Taburete = 0
-      comanda.mhb.Comentario_Ticket_Aparcado = ""
+      comanda.Cabecera.Referencia_Tickets_Aparcados = 0
+      comanda.Cabecera.Numero_Ticket_Aparcado = 0
+      comanda.Cabecera.Taburete = 0
+      comanda.Cabecera.Comentario_Ticket_Aparcado = ""
 
-      comanda.mhb.Total_Lineas = signo * documento.guc.Total_Lineas
-      comanda.mhb.Recargo_Pct = signo * documento.guc.Recargo_Pct
-      comanda.mhb.Recargo_Base = signo * documento.guc.Recargo_Base
-      comanda.mhb.Recargo_Total = signo * documento.guc.Recargo_Importe
-      comanda.mhb.Recargo_De_Pct = False
-      comanda.mhb.Dto_Pct = signo * documento.guc.Dto_Pct
-      comanda.mhb.Dto_Base = signo * documento.guc.Dto_Base
-      comanda.mhb.Dto_Total = signo * documento.guc.Dto_Importe
-      comanda.mhb.Dto_De_Pct = False
+      comanda.Cabecera.Total_Lineas = signo * documento.Cabecera.Total_Lineas
+      comanda.Cabecera.Recargo_Pct = signo * documento.Cabecera.Recargo_Pct
+      comanda.Cabecera.Recargo_Base = signo * documento.Cabecera.Recargo_Base
+      comanda.Cabecera.Recargo_Total = signo * documento.Cabecera.Recargo_Importe
+      comanda.Cabecera.Recargo_De_Pct = False
+      comanda.Cabecera.Dto_Pct = signo * documento.Cabecera.Dto_Pct
+      comanda.Cabecera.Dto_Base = signo * documento.Cabecera.Dto_Base
+      comanda.Cabecera.Dto_Total = signo * documento.Cabecera.Dto_Importe
+      comanda.Cabecera.Dto_De_Pct = False
 
-      comanda.mhb.Base1 = signo * documento.guc.Base1
-      comanda.mhb.Base2 = signo * documento.guc.Base2
-      comanda.mhb.Base3 = signo * documento.guc.Base3
-      comanda.mhb.Base4 = signo * documento.guc.Base4
-      comanda.mhb.Base5 = signo * documento.guc.Base5
+      comanda.Cabecera.Base1 = signo * documento.Cabecera.Base1
+      comanda.Cabecera.Base2 = signo * documento.Cabecera.Base2
+      comanda.Cabecera.Base3 = signo * documento.Cabecera.Base3
+      comanda.Cabecera.Base4 = signo * documento.Cabecera.Base4
+      comanda.Cabecera.Base5 = signo * documento.Cabecera.Base5
 
-      comanda.mhb.Codigo_IVA1 = documento.guc.Codigo_IVA1
-      comanda.mhb.Codigo_IVA2 = documento.guc.Codigo_IVA2
-      comanda.mhb.Codigo_IVA3 = documento.guc.Codigo_IVA3
-      comanda.mhb.Codigo_IVA4 = documento.guc.Codigo_IVA4
-      comanda.mhb.Codigo_IVA5 = documento.guc.Codigo_IVA5
+      comanda.Cabecera.Codigo_IVA1 = documento.Cabecera.Codigo_IVA1
+      comanda.Cabecera.Codigo_IVA2 = documento.Cabecera.Codigo_IVA2
+      comanda.Cabecera.Codigo_IVA3 = documento.Cabecera.Codigo_IVA3
+      comanda.Cabecera.Codigo_IVA4 = documento.Cabecera.Codigo_IVA4
+      comanda.Cabecera.Codigo_IVA5 = documento.Cabecera.Codigo_IVA5
 
-      comanda.mhb.IVA1 = documento.guc.IVA1
-      comanda.mhb.IVA2 = documento.guc.IVA2
-      comanda.mhb.IVA3 = documento.guc.IVA3
-      comanda.mhb.IVA4 = documento.guc.IVA4
-      comanda.mhb.IVA5 = documento.guc.IVA5
+      comanda.Cabecera.IVA1 = documento.Cabecera.IVA1
+      comanda.Cabecera.IVA2 = documento.Cabecera.IVA2
+      comanda.Cabecera.IVA3 = documento.Cabecera.IVA3
+      comanda.Cabecera.IVA4 = documento.Cabecera.IVA4
+      comanda.Cabecera.IVA5 = documento.Cabecera.IVA5
 
-      comanda.mhb.Importe_IVA1 = signo * documento.guc.Importe_IVA1
-      comanda.mhb.Importe_IVA2 = signo * documento.guc.Importe_IVA2
-      comanda.mhb.Importe_IVA3 = signo * documento.guc.Importe_IVA3
-      comanda.mhb.Importe_IVA4 = signo * documento.guc.Importe_IVA4
-      comanda.mhb.Importe_IVA5 = signo * documento.guc.Importe_IVA5
+      comanda.Cabecera.Importe_IVA1 = signo * documento.Cabecera.Importe_IVA1
+      comanda.Cabecera.Importe_IVA2 = signo * documento.Cabecera.Importe_IVA2
+      comanda.Cabecera.Importe_IVA3 = signo * documento.Cabecera.Importe_IVA3
+      comanda.Cabecera.Importe_IVA4 = signo * documento.Cabecera.Importe_IVA4
+      comanda.Cabecera.Importe_IVA5 = signo * documento.Cabecera.Importe_IVA5
 
-      comanda.mhb.Total_Comanda = signo * documento.guc.Total_Documento
-      comanda.mhb.Propina = signo * documento.guc.Propina
-      comanda.mhb.Total_Con_Propina = signo * documento.guc.Total_Con_Propina
-      comanda.mhb.IVA_Incluido = documento.guc.IVA_Incluido
+      comanda.Cabecera.Total_Comanda = signo * documento.Cabecera.Total_Documento
+      comanda.Cabecera.Propina = signo * documento.Cabecera.Propina
+      comanda.Cabecera.Total_Con_Propina = signo * documento.Cabecera.Total_Con_Propina
+      comanda.Cabecera.IVA_Incluido = documento.Cabecera.IVA_Incluido
 
-      comanda.mhb.Num_Comanda_Cocina = SettingsHeaderValidator.blib()
-      comanda.mhb.Puntos_Obtenidos = 0
-      comanda.mhb.Puntos_Regalo = 0
-      comanda.mhb.Total_Bultos = signo * documento.guc.Numero_Articulos
-      comanda.mhb.Tipo_Slip = 0
-      comanda.mhb.Numero_Slip = 0
-      comanda.mhb.Numero_Saltos_Slip = 0
-      comanda.mhb.Comprobante_Emitido = False
-      comanda.mhb.Num_Impresiones = 0
-      comanda.mhb.Personal = documento.guc.Personal
-      comanda.mhb.Regalo = False
-      comanda.mhb.Tipo_Vip = documento.guc.Tipo_Vip
-      comanda.mhb.Nota_Cabecera1 = documento.guc.Nota_Cabecera1
-      comanda.mhb.Nota_Cabecera2 = documento.guc.Nota_Cabecera2
-      comanda.mhb.Nota_Cabecera3 = documento.guc.Nota_Cabecera3
-      comanda.mhb.Labware = False
-      comanda.mhb.Inet_Ticket = 0
-      comanda.mhb.Inet_Clave = ""
-      comanda.mhb.Inet_Minutos = 0
-      comanda.mhb.Inet_Usuario = ""
-      comanda.mhb.ImporteACobrarEnPuntos_SDO = 0
-      comanda.mhb.SuTurno = 0
-      comanda.mhb.Jalsavelnda = False
-      comanda.mhb.Weblink = 0
-      comanda.mhb.QueHacerConDescuento = 0
-      comanda.mhb.Tipo_Precio_Comanda = 0
-      comanda.mhb.NumeroReferenciaAnulaciones = SettingsHeaderValidator.blic()
-      comanda.mhb.Tipo_Comanda_Weblink = mhb.Tipo
-      comanda.mhb.IdWeblink = 0
-      comanda.mhb.IdMarketplace = ""
-      comanda.mhb.Market = 0
-      comanda.mhb.MarketName = ""
-      comanda.mhb.HoraPreparacion = zSQL.FechaMinima
-      comanda.mhb.HoraEjecucion = zSQL.FechaMinima
-      comanda.mhb.Estado = 1
-      comanda.mhb.CodigoInformativo = documento.guc.CodigoInformativo
-      comanda.mhb.ComandaFacturada_Weblink = False
+      comanda.Cabecera.Num_Comanda_Cocina = SettingsHeaderValidator.blib()
+      comanda.Cabecera.Puntos_Obtenidos = 0
+      comanda.Cabecera.Puntos_Regalo = 0
+      comanda.Cabecera.Total_Bultos = signo * documento.Cabecera.Numero_Articulos
+      comanda.Cabecera.Tipo_Slip = 0
+      comanda.Cabecera.Numero_Slip = 0
+      comanda.Cabecera.Numero_Saltos_Slip = 0
+      comanda.Cabecera.Comprobante_Emitido = False
+      comanda.Cabecera.Num_Impresiones = 0
+      comanda.Cabecera.Personal = documento.Cabecera.Personal
+      comanda.Cabecera.Regalo = False
+      comanda.Cabecera.Tipo_Vip = documento.Cabecera.Tipo_Vip
+      comanda.Cabecera.Nota_Cabecera1 = documento.Cabecera.Nota_Cabecera1
+      comanda.Cabecera.Nota_Cabecera2 = documento.Cabecera.Nota_Cabecera2
+      comanda.Cabecera.Nota_Cabecera3 = documento.Cabecera.Nota_Cabecera3
+      comanda.Cabecera.Labware = False
+      comanda.Cabecera.Inet_Ticket = 0
+      comanda.Cabecera.Inet_Clave = ""
+      comanda.Cabecera.Inet_Minutos = 0
+      comanda.Cabecera.Inet_Usuario = ""
+      comanda.Cabecera.ImporteACobrarEnPuntos_SDO = 0
+      comanda.Cabecera.SuTurno = 0
+      comanda.Cabecera.Jalsavelnda = False
+      comanda.Cabecera.Weblink = 0
+      comanda.Cabecera.QueHacerConDescuento = 0
+      comanda.Cabecera.Tipo_Precio_Comanda = 0
+      comanda.Cabecera.NumeroReferenciaAnulaciones = SettingsHeaderValidator.blic()
+      comanda.Cabecera.Tipo_Comanda_Weblink = Cabecera.Tipo
+      comanda.Cabecera.IdWeblink = 0
+      comanda.Cabecera.IdMarketplace = ""
+      comanda.Cabecera.Market = 0
+      comanda.Cabecera.MarketName = ""
+      comanda.Cabecera.HoraPreparacion = zSQL.FechaMinima
+      comanda.Cabecera.HoraEjecucion = zSQL.FechaMinima
+      comanda.Cabecera.Estado = 1
+      comanda.Cabecera.CodigoInformativo = documento.Cabecera.CodigoInformativo
+      comanda.Cabecera.ComandaFacturada_Weblink = False
 
-      If documento.guc.Tipo <> 4 Then
+      If documento.Cabecera.Tipo <> 4 Then
          AñadirLineasDesdeDocumento(documento, comanda, signo, tasas, tarifa)
       Else
          Dim albaran As New DocumentoVenta(True, True, True, True, True, True, True, True)
@@ -2540,10 +2609,10 @@ Partial Public Class Order2
 
          lineaNueva = DirectCast(comanda.Lin(Tabla.Lineas).NewRow(), CapaDatos.DsComandas.Comandas_LineasRow)
 
-         lineaNueva.Tipo = comanda.mhb.Tipo
-         lineaNueva.Salon_Barra = comanda.mhb.Salon_Barra
-         lineaNueva.Numero_Referencia = comanda.mhb.Numero_Referencia
-         lineaNueva.Terminal = comanda.mhb.Terminal
+         lineaNueva.Tipo = comanda.Cabecera.Tipo
+         lineaNueva.Salon_Barra = comanda.Cabecera.Salon_Barra
+         lineaNueva.Numero_Referencia = comanda.Cabecera.Numero_Referencia
+         lineaNueva.Terminal = comanda.Cabecera.Terminal
          lineaNueva.Linea = comanda.Lineas_MaximoValorEntero(Tabla.Lineas) + 1
 
          lineaNueva.PLU = lineaDoc.PLU
@@ -2572,7 +2641,7 @@ Partial Public Class Order2
          lineaNueva.Empleado = lineaDoc.Empleado
 
          ahora = DateTime.Now
-         lineaNueva.Hora = New DateTime(comanda.mhb.Fecha.Year, comanda.mhb.Fecha.Month, comanda.mhb.Fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
+         lineaNueva.Hora = New DateTime(comanda.Cabecera.Fecha.Year, comanda.Cabecera.Fecha.Month, comanda.Cabecera.Fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
 
          lineaNueva.Invitacion = lineaDoc.Invitacion
          lineaNueva.Motivo_Invitacion = lineaDoc.Motivo_Invitacion

@@ -4,7 +4,7 @@ Imports CapaUtil
 
 ''' <summary>
 ''' Base for building external orders from invoiced tickets. BuildOrder reads the ticket lines from
-''' Lin(1) and the header totals from mhb.
+''' Lin(1) and the header totals from Cabecera.
 ''' </summary>
 Public MustInherit Class OrderBuilderBase
 
@@ -47,8 +47,8 @@ Public MustInherit Class OrderBuilderBase
         rsOrdenIxverenda.seller = New Seller With {.identifier = cdu.ToString}
         rsOrdenIxverenda.ordered_items = New List(Of Ordered_Items)
         ' The amount due is the total including tip minus the IGIC amount, narrowed to Single.
-        rsOrdenIxverenda.invoice = New Invoice With {.total_payment_due = New Total_Payment_Due With {.price = Convert.ToSingle(ordenFacturada.mhb.Total_Con_Propina - ordenFacturada.informacion_igic_importe)}}
-        rsOrdenIxverenda.total_quantity = ordenFacturada.mhb.Total_Bultos
+        rsOrdenIxverenda.invoice = New Invoice With {.total_payment_due = New Total_Payment_Due With {.price = Convert.ToSingle(ordenFacturada.Cabecera.Total_Con_Propina - ordenFacturada.informacion_igic_importe)}}
+        rsOrdenIxverenda.total_quantity = ordenFacturada.Cabecera.Total_Bultos
 
         For Each linea As DsComandas.Comandas_LineasRow In ordenFacturada.Lin(1).Select()
             Dim TESC As String = ""
@@ -65,7 +65,7 @@ Public MustInherit Class OrderBuilderBase
             ' Unit text is "2" for weighed items and "1" otherwise. IIf evaluates both branches,
             ' so Total_Sin_Dto_Linea / Unidades runs even when Suplemento is zero.
             Dim nol As New Ordered_Items With {.identifier = TESC, .description = linea.Descripcion_Ticket, .order_item_number = linea.Linea.ToString, .order_quantity = New Quantity_Value With {.unit_text = IIf(linea.Articulo_De_Peso, "2", "1").ToString, .value = linea.Unidades}, .price_specification = New Price_Specification With {.price = linea.Total_Sin_Dto_Linea}, .ordered_item = New Item_Offer With {.external_id = linea.PLU.ToString, .price_specification = New Unit_Price With {.price = IIf(linea.Suplemento = 0, linea.Precio, linea.Total_Sin_Dto_Linea / linea.Unidades)}}}
-            If linea.Dto1_Importe <> 0 OrElse ordenFacturada.mhb.Dto_Total <> 0 Then
+            If linea.Dto1_Importe <> 0 OrElse ordenFacturada.Cabecera.Dto_Total <> 0 Then
                 ' The department is the first three characters of the identifier. It is set only
                 ' on lines reached by a line or general discount.
                 nol.ordered_item.department = zRutinas.Left(nol.identifier, 3, False)
@@ -83,11 +83,11 @@ Public MustInherit Class OrderBuilderBase
             rsOrdenIxverenda.ordered_items.Add(nol)
         Next linea
 
-        If ordenFacturada.mhb.Dto_Total <> 0 Then
+        If ordenFacturada.Cabecera.Dto_Total <> 0 Then
             'cuánto han consumido los dtos individuales que ha sufrido cada articulo
             Dim a_acumulado_en_total_offers As Decimal
             If rsOrdenIxverenda.discounts Is Nothing Then rsOrdenIxverenda.discounts = New List(Of Discount)   'sólo si no ha sufrido dtos de linea, de lo contrario sí está inicializada
-            Dim rsOrdenIxverendaDiscounts As New Discount With {.amount = ordenFacturada.mhb.Dto_Total, .percentage = ordenFacturada.mhb.Dto_Pct, .description = zRutinas.Left(IIf(ordenFacturada.mhb.Dto_De_Pct, String.Format("Dto general {0}%", zDecimales.bDecPorcentaje(ordenFacturada.mhb.Dto_Pct)), String.Format("Dto general {0}", zDecimales.bDecPrecioParaTotal(ordenFacturada.mhb.Dto_Total))), 20, False), .participating_ordered_items = New List(Of Participating_ordered_item)}
+            Dim rsOrdenIxverendaDiscounts As New Discount With {.amount = ordenFacturada.Cabecera.Dto_Total, .percentage = ordenFacturada.Cabecera.Dto_Pct, .description = zRutinas.Left(IIf(ordenFacturada.Cabecera.Dto_De_Pct, String.Format("Dto general {0}%", zDecimales.bDecPorcentaje(ordenFacturada.Cabecera.Dto_Pct)), String.Format("Dto general {0}", zDecimales.bDecPrecioParaTotal(ordenFacturada.Cabecera.Dto_Total))), 20, False), .participating_ordered_items = New List(Of Participating_ordered_item)}
             ' Stops before the last line, which takes the remainder instead of a proportional
             ' share. With a single line the loop does not run and the whole discount goes to that
             ' line.
@@ -102,7 +102,7 @@ Public MustInherit Class OrderBuilderBase
                     ' The share is proportional to the line total. For example, 30 of 100 with a
                     ' general discount of 10 gives 3. A Total_Lineas of zero throws on Decimal
                     ' division.
-                    Dim dto_item As Decimal = zDecimales.FPrecioParaTotal((dr.Total_Linea * ordenFacturada.mhb.Dto_Total) / ordenFacturada.mhb.Total_Lineas)
+                    Dim dto_item As Decimal = zDecimales.FPrecioParaTotal((dr.Total_Linea * ordenFacturada.Cabecera.Dto_Total) / ordenFacturada.Cabecera.Total_Lineas)
                     rsOrdenIxverendaDiscounts.participating_ordered_items.Add(New Participating_ordered_item() With {.order_item_number = it.order_item_number, .quantity = it.order_quantity.value, .gifted_units = 0, .gifted_amount = dto_item, .net_discounted_amount = dto_item})
                     a_acumulado_en_total_offers = a_acumulado_en_total_offers + dto_item
                     If it.price_specification.gross_price Is Nothing Then
@@ -118,7 +118,7 @@ Public MustInherit Class OrderBuilderBase
                 End If
             Next i
             'resto que me pueda quedar si redondeando me quede alguna diferencia
-            Dim diferencia As Decimal = (ordenFacturada.mhb.Dto_Total - a_acumulado_en_total_offers)
+            Dim diferencia As Decimal = (ordenFacturada.Cabecera.Dto_Total - a_acumulado_en_total_offers)
             ' If the other shares round to 3.33 and 3.33 of a 10 discount, the last line takes
             ' 3.34. When the difference is zero, the last line gets no entry in the general
             ' discount.

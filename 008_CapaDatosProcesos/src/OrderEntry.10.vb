@@ -118,7 +118,7 @@ Partial Public Class OrderEntry
                     Return
                 End If
                 ' Tipo is held as Decimal and goes through Integer to reach the enum.
-                Dim docType As CapaUtil.ModTiposTpv.TiposDocumento = CType(CInt(document.guc.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)
+                Dim docType As CapaUtil.ModTiposTpv.TiposDocumento = CType(CInt(document.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)
                 If docType = CapaUtil.ModTiposTpv.TiposDocumento.Abono Then
                     MessageBoxError(Traducs.Traducs.Traduc(9311), False, False)
                     Return
@@ -129,16 +129,16 @@ Partial Public Class OrderEntry
                 End If
                 ' The confirmation defaults to Yes. Every check from here up to the Monedero step
                 ' returns before any refund action has started.
-                If MessageBoxPregunta(String.Format(Traducs.Traducs.Traduc(9318), document.guc.Numero_Documento), MessageBoxButtons.YesNo, DialogResult.Yes) = DialogResult.Yes Then
-                    If document.guc.Abonado Then
+                If MessageBoxPregunta(String.Format(Traducs.Traducs.Traduc(9318), document.Cabecera.Numero_Documento), MessageBoxButtons.YesNo, DialogResult.Yes) = DialogResult.Yes Then
+                    If document.Cabecera.Abonado Then
                         MessageBoxError(Traducs.Traducs.Traduc(9320), False, False)
                         Return
                     End If
-                    If document.guc.Total_Con_Propina > document.bbca Then
+                    If document.Cabecera.Total_Con_Propina > document.bbca Then
                         MessageBoxError(Traducs.Traducs.Traduc(9321), False, False)
                         Return
                     End If
-                    If document.guc.Total_Con_Propina < 0D Then
+                    If document.Cabecera.Total_Con_Propina < 0D Then
                         MessageBoxError(Traducs.Traducs.Traduc(21945), False, False)
                         Return
                     End If
@@ -146,12 +146,12 @@ Partial Public Class OrderEntry
                         MessageBoxError(Traducs.Traducs.Traduc(9322), False, False)
                         Return
                     End If
-                    If document.guc.Num_Habitacion_Hotel.Trim() <> "" Then
+                    If document.Cabecera.Num_Habitacion_Hotel.Trim() <> "" Then
                         MessageBoxError(Traducs.Traducs.Traduc(9323), False, False)
                         Return
                     End If
                     ' Tipo 5 is tested by its raw value, separately from the enum checks above.
-                    If document.guc.Tipo = 5D Then
+                    If document.Cabecera.Tipo = 5D Then
                         MessageBoxError(Traducs.Traducs.Traduc(9324), False, False)
                         Return
                     End If
@@ -225,8 +225,8 @@ Partial Public Class OrderEntry
                         ' date. Otherwise the empty table is still passed to PerchaWriter.qql
                         ' after saving. Declining the prompt, whose default is No, stops the
                         ' refund.
-                        If document.guc.Fecha = _sessionDate Then
-                            hangers = CloakroomSettings.qql(document.guc)
+                        If document.Cabecera.Fecha = _sessionDate Then
+                            hangers = CloakroomSettings.qql(document.Cabecera)
                             If hangers.Count > 0 Then
                                 Dim message As String
                                 Select Case docType
@@ -246,11 +246,11 @@ Partial Public Class OrderEntry
                         ' An empty series from qfw falls back to the original's series. A
                         ' different series is accepted only when ConfigContext.qhp accepts
                         ' header.DocumentSeries.
-                        Dim creditSeries As String = ConfigContext.qfw(document.guc.IVA_Incluido)
+                        Dim creditSeries As String = ConfigContext.qfw(document.Cabecera.IVA_Incluido)
                         If creditSeries = "" Then
-                            creditSeries = document.guc.Serie
+                            creditSeries = document.Cabecera.Serie
                         End If
-                        If creditSeries <> document.guc.Serie AndAlso Not ConfigContext.qhp(header.DocumentSeries) Then
+                        If creditSeries <> document.Cabecera.Serie AndAlso Not ConfigContext.qhp(header.DocumentSeries) Then
                             MessageBoxError(String.Format(Traducs.Traducs.Traduc(21946), header.DocumentSeries), False, False)
                             Return
                         End If
@@ -308,7 +308,7 @@ Partial Public Class OrderEntry
                                         If cardLine Is Nothing OrElse cardLine._paymentMethod Is Nothing Then
                                             Return
                                         End If
-                                        If Not oss(document.guc.Referencia_Visa, cardReference, cardLine._paymentMethod, cardLine._amount) Then
+                                        If Not oss(document.Cabecera.Referencia_Visa, cardReference, cardLine._paymentMethod, cardLine._amount) Then
                                             Return
                                         End If
                                     End If
@@ -382,7 +382,7 @@ Partial Public Class OrderEntry
                                 End If
                                 ' And evaluates both sides. nmg is skipped only when atfe is set
                                 ' and the credit note total is exactly zero.
-                                If Not (AppConfig.SessionSettings.atfe And creditNote.guc.Total_Con_Propina = 0D) Then
+                                If Not (AppConfig.SessionSettings.atfe And creditNote.Cabecera.Total_Con_Propina = 0D) Then
                                     Dim session As New CashierSession(creditNote, Me)
                                     nmg(True, session)
                                 End If
@@ -390,39 +390,39 @@ Partial Public Class OrderEntry
                                 ' zero. Delivery credit notes use ClientEditor and all others use
                                 ' CustomerMaintenance. Puntos_Acumulados is set before Grabar, so
                                 ' the refreshed balance goes into the saved document.
-                                If _configuration.HasLoyalty AndAlso creditNote.guc.Codigo_Cliente > 0D Then
-                                    If creditNote.guc.Servicio_Domicilio Then
-                                        Dim client As ClientEditor = ClientEditor.blal(creditNote.guc.Codigo_Cliente)
+                                If _configuration.HasLoyalty AndAlso creditNote.Cabecera.Codigo_Cliente > 0D Then
+                                    If creditNote.Cabecera.Servicio_Domicilio Then
+                                        Dim client As ClientEditor = ClientEditor.blal(creditNote.Cabecera.Codigo_Cliente)
                                         If client IsNot Nothing AndAlso client.HayDatos() Then
-                                            If creditNote.guc.Total_Puntos <> 0D OrElse creditNote.guc.Total_Puntos_Regalo <> 0D Then
+                                            If creditNote.Cabecera.Total_Puntos <> 0D OrElse creditNote.Cabecera.Total_Puntos_Regalo <> 0D Then
                                                 Dim pointsError As String = ""
                                                 ' Points move by Total_Puntos minus
                                                 ' Total_Puntos_Regalo, so 40 and 10 give 30. A
                                                 ' failure is only reported, and Puntos_Acumulados is
                                                 ' still refreshed.
-                                                If Not ClientEditor.agol(client.agok.Codigo, creditNote.guc.Total_Puntos - creditNote.guc.Total_Puntos_Regalo, _sessionDate, creditNote.guc.Terminal, pointsError) Then
+                                                If Not ClientEditor.agol(client.agok.Codigo, creditNote.Cabecera.Total_Puntos - creditNote.Cabecera.Total_Puntos_Regalo, _sessionDate, creditNote.Cabecera.Terminal, pointsError) Then
                                                     MessageBoxError(Traducs.Traducs.Traduc(9391) & vbCrLf & pointsError, False, False)
                                                 End If
                                             End If
-                                            creditNote.guc.Puntos_Acumulados = ClientEditor.agol(client.agok.Codigo, String.Empty)
+                                            creditNote.Cabecera.Puntos_Acumulados = ClientEditor.agol(client.agok.Codigo, String.Empty)
                                         End If
                                     Else
-                                        Dim customer As CustomerMaintenance = CustomerMaintenance.agla(creditNote.guc.Codigo_Cliente)
+                                        Dim customer As CustomerMaintenance = CustomerMaintenance.agla(creditNote.Cabecera.Codigo_Cliente)
                                         If customer IsNot Nothing AndAlso customer.HayDatos() Then
-                                            If creditNote.guc.Total_Puntos <> 0D OrElse creditNote.guc.Total_Puntos_Regalo <> 0D Then
+                                            If creditNote.Cabecera.Total_Puntos <> 0D OrElse creditNote.Cabecera.Total_Puntos_Regalo <> 0D Then
                                                 Dim customerPointsError As String = ""
-                                                If Not CustomerMaintenance.agju(customer.aghr.Codigo, creditNote.guc.Total_Puntos - creditNote.guc.Total_Puntos_Regalo, _sessionDate, creditNote.guc.Terminal, customerPointsError) Then
+                                                If Not CustomerMaintenance.agju(customer.aghr.Codigo, creditNote.Cabecera.Total_Puntos - creditNote.Cabecera.Total_Puntos_Regalo, _sessionDate, creditNote.Cabecera.Terminal, customerPointsError) Then
                                                     MessageBoxError(Traducs.Traducs.Traduc(9391) & vbCrLf & customerPointsError, False, False)
                                                 End If
                                             End If
-                                            creditNote.guc.Puntos_Acumulados = CustomerMaintenance.agjs(customer.aghr.Codigo, String.Empty)
+                                            creditNote.Cabecera.Puntos_Acumulados = CustomerMaintenance.agjs(customer.aghr.Codigo, String.Empty)
                                         End If
                                     End If
                                 End If
                                 ' The card balance is written only when the original had a
                                 ' Monedero amount.
                                 If cardBalance <> 0D Then
-                                    creditNote.guc.Saldo_Tarjeta = CardPaymentService.ajyq(cardState, cardCode, cardBalance, _sessionDate, creditNote.guc.Terminal, document.guc)
+                                    creditNote.Cabecera.Saldo_Tarjeta = CardPaymentService.ajyq(cardState, cardCode, cardBalance, _sessionDate, creditNote.Cabecera.Terminal, document.Cabecera)
                                 End If
                                 ' The string is cleared first, so it stays empty unless
                                 ' _scaleBarcodeSender accepts the credit note. Its layout is
@@ -430,18 +430,18 @@ Partial Public Class OrderEntry
                                 ' to six digits, then a trailing 0. With TotalTax 125, Numero 42
                                 ' and Terminal 3 the result is 1250000420000030. PadLeft never
                                 ' truncates, so longer numbers make the string wider.
-                                creditNote.guc.CadenaBalanzaRENVEREL = ""
+                                creditNote.Cabecera.CadenaBalanzaRENVEREL = ""
                                 If _scaleBarcodeSender IsNot Nothing AndAlso _scaleBarcodeSender.pth(creditNote) Then
-                                    creditNote.guc.CadenaBalanzaRENVEREL = _scaleBarcodeSender.TotalTax.ToString() & creditNote.guc.Numero.ToString().PadLeft(6, "0"c) & creditNote.guc.Terminal.ToString().PadLeft(6, "0"c) & "0"
+                                    creditNote.Cabecera.CadenaBalanzaRENVEREL = _scaleBarcodeSender.TotalTax.ToString() & creditNote.Cabecera.Numero.ToString().PadLeft(6, "0"c) & creditNote.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
                                 End If
                                 ' These are reset just before saving, whatever
                                 ' GenerarAbonoConLineas put in them.
-                                creditNote.guc.Inet_Ticket = 0D
-                                creditNote.guc.Inet_Clave = ""
-                                creditNote.guc.Inet_Minutos = 0D
-                                creditNote.guc.Inet_Usuario = ""
+                                creditNote.Cabecera.Inet_Ticket = 0D
+                                creditNote.Cabecera.Inet_Clave = ""
+                                creditNote.Cabecera.Inet_Minutos = 0D
+                                creditNote.Cabecera.Inet_Usuario = ""
                                 ' Every credit note field is set above this call, and nothing
-                                ' below assigns to creditNote.guc.
+                                ' below assigns to creditNote.Cabecera.
                                 creditNote.Grabar(False, True, True, True)
                                 If serials.Count > 0 Then
                                     SerialNumberRegistry.qit(serials)
@@ -455,24 +455,24 @@ Partial Public Class OrderEntry
                                 If Not Global.TicketPrinter.ahgt(creditNote, document, _configuration, printError) Then
                                     ntg(Traducs.Traducs.Traduc(16138) & vbCrLf & vbCrLf & printError, False)
                                 End If
-                                TicketPrinter.agzx(creditNote.guc.Tipo, creditNote.guc.Total_Con_Propina, creditNote.guc.Cambio)
+                                TicketPrinter.agzx(creditNote.Cabecera.Tipo, creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Cambio)
                                 If printCopy Then
                                     creditNote.gwp()
                                 End If
                                 DocumentLedger.ppc(creditNote)
-                                Dim creditType As CapaUtil.ModTiposTpv.TiposDocumento = CType(CInt(creditNote.guc.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)
-                                Dim creditNoteNumber As Integer = CInt(creditNote.guc.Numero)
+                                Dim creditType As CapaUtil.ModTiposTpv.TiposDocumento = CType(CInt(creditNote.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)
+                                Dim creditNoteNumber As Integer = CInt(creditNote.Cabecera.Numero)
                                 ' The field names don't follow the values. _withholding takes the
                                 ' terminal, _net the total with tip, _vat the delivered amount,
                                 ' _surcharge the change and _gross the article count.
                                 _lastSale._documentType = creditType
-                                _lastSale._series = creditNote.guc.Serie
+                                _lastSale._series = creditNote.Cabecera.Serie
                                 _lastSale._number = creditNoteNumber
-                                _lastSale._withholding = creditNote.guc.Terminal
-                                _lastSale._net = creditNote.guc.Total_Con_Propina
-                                _lastSale._vat = creditNote.guc.Importe_Entregado
-                                _lastSale._surcharge = creditNote.guc.Cambio
-                                _lastSale._gross = creditNote.guc.Numero_Articulos
+                                _lastSale._withholding = creditNote.Cabecera.Terminal
+                                _lastSale._net = creditNote.Cabecera.Total_Con_Propina
+                                _lastSale._vat = creditNote.Cabecera.Importe_Entregado
+                                _lastSale._surcharge = creditNote.Cabecera.Cambio
+                                _lastSale._gross = creditNote.Cabecera.Numero_Articulos
                                 Dim numberedHandler As DocumentNumberedHandler = _saleLineAdded
                                 If numberedHandler IsNot Nothing Then
                                     numberedHandler.Invoke(_lastSale._series, _lastSale._number, _lastSale._net)
@@ -493,7 +493,7 @@ Partial Public Class OrderEntry
                                 ' A registration failure is only shown.
                                 If LocalRegister IsNot Nothing Then
                                     Dim registerError As String = ""
-                                    If Not LocalRegister.agwv(creditNote.guc.Serie, creditNote.guc.Numero, creditNote.guc.Tipo, registerError) Then
+                                    If Not LocalRegister.agwv(creditNote.Cabecera.Serie, creditNote.Cabecera.Numero, creditNote.Cabecera.Tipo, registerError) Then
                                         MessageBoxError(registerError, False, False)
                                     End If
                                 End If
@@ -501,13 +501,13 @@ Partial Public Class OrderEntry
                                 ouj()
                                 ' Gift credit notes skip CashierNotices. Lin(8) is cast to the
                                 ' payments table type.
-                                If Not creditNote.guc.Regalo Then
+                                If Not creditNote.Cabecera.Regalo Then
                                     CashierNotices.pqw(CType(creditNote.Lin(8), CapaDatos.DsDocumentos.Documentos_PagosDataTable), _configuration, False)
                                 End If
                                 ojl()
                                 Dim totalsHandler As DocumentTotalsHandler = _saleCompleted
                                 If totalsHandler IsNot Nothing Then
-                                    totalsHandler.Invoke(CType(CInt(creditNote.guc.Tipo), CapaUtil.ModTiposTpv.TiposDocumento), creditNote.guc.Total_Con_Propina, creditNote.guc.Importe_Entregado, creditNote.guc.Cambio, creditNote.guc.Numero_Articulos)
+                                    totalsHandler.Invoke(CType(CInt(creditNote.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento), creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Importe_Entregado, creditNote.Cabecera.Cambio, creditNote.Cabecera.Numero_Articulos)
                                 End If
                                 ' This is reached only on the success path. Every earlier Return
                                 ' leaves the scale lock and nwb untouched.

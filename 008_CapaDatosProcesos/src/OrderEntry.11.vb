@@ -240,7 +240,7 @@ Partial Public Class OrderEntry
         If Not TpvAlQueTranferir.mqn(ModTiposTpv.TiposComanda.Mesa, salonDestino, mesaDestino, TerminalNumber, _sessionDate, TerminalId, nqj(ModTiposTpv.TiposComanda.Mesa), DsDebeSer) Then
             MessageBoxError(DsDebeSer, False, False)
             Exit Sub
-        ElseIf TpvAlQueTranferir.mhb.Personal Then
+        ElseIf TpvAlQueTranferir.Cabecera.Personal Then
             DsDebeSer = Traducs.Traducs.Traduc(21592)
             MessageBoxError(DsDebeSer, False, False)
             TpvAlQueTranferir.mss()
@@ -254,7 +254,7 @@ Partial Public Class OrderEntry
             ' The customer is copied further down only when bdPedirValidacion is set. That happens
             ' only if the destination has no customer. Answering No continues without copying;
             ' Cancel abandons the transfer.
-            If edTodasLasLineas AndAlso CurrentOrder.mhb.Codigo_Cliente > 0 AndAlso CurrentOrder.mhb.Codigo_Cliente <> TpvAlQueTranferir.mhb.Codigo_Cliente Then
+            If edTodasLasLineas AndAlso CurrentOrder.Cabecera.Codigo_Cliente > 0 AndAlso CurrentOrder.Cabecera.Codigo_Cliente <> TpvAlQueTranferir.Cabecera.Codigo_Cliente Then
 
                 dg = MessageBoxPregunta(Traduc(9261), MessageBoxButtons.YesNoCancel, System.Windows.Forms.DialogResult.Yes)
                 If dg = System.Windows.Forms.DialogResult.Cancel Then
@@ -263,7 +263,7 @@ Partial Public Class OrderEntry
 
                 ElseIf dg = System.Windows.Forms.DialogResult.Yes Then
 
-                    If TpvAlQueTranferir.mhb.Codigo_Cliente > 0 Then
+                    If TpvAlQueTranferir.Cabecera.Codigo_Cliente > 0 Then
                         DsDebeSer = Traduc(9262) & vbNewLine & Traduc(4171)
                         dg = MessageBoxPregunta(DsDebeSer, MessageBoxButtons.YesNo, System.Windows.Forms.MessageBoxIcon.Exclamation, System.Windows.Forms.DialogResult.Yes)
                         If dg = System.Windows.Forms.DialogResult.No Then
@@ -277,7 +277,7 @@ Partial Public Class OrderEntry
 
             Dim bdPasarAlCliente_Market As Boolean = False
             ' Market data is copied only when the source holds -9999 and the destination does not.
-            If CurrentOrder.mhb.Market = -9999 AndAlso TpvAlQueTranferir.mhb.Market <> -9999 Then
+            If CurrentOrder.Cabecera.Market = -9999 AndAlso TpvAlQueTranferir.Cabecera.Market <> -9999 Then
                 bdPasarAlCliente_Market = True
             End If
 
@@ -304,12 +304,12 @@ Partial Public Class OrderEntry
 
             ' Covers are asked only for a bar source whose destination has no covers and when oxa
             ' holds.
-            If _orderType <> ModTiposTpv.TiposComanda.Mesa AndAlso TpvAlQueTranferir.mhb.Comensales <= 0 AndAlso oxa(salonDestino, bdLaComandaDestinoEstabaVacia) Then
+            If _orderType <> ModTiposTpv.TiposComanda.Mesa AndAlso TpvAlQueTranferir.Cabecera.Comensales <= 0 AndAlso oxa(salonDestino, bdLaComandaDestinoEstabaVacia) Then
 
                 Dim bdLaSeleccionCars_estuvo_Bien As Boolean = False
                 Dim ComensalesEstimados, SeleccionCars_ As Integer
 
-                ComensalesEstimados = System.Math.Max(TpvAlQueTranferir.mhb.Comensales, 0)
+                ComensalesEstimados = System.Math.Max(TpvAlQueTranferir.Cabecera.Comensales, 0)
 
                 If bdLaComandaDestinoEstabaVacia Then
 
@@ -357,7 +357,7 @@ Partial Public Class OrderEntry
 
                     For Each Lin2 As DsComandas.Comandas_LineasRow In DgVentasNormales
 
-                        nxc(Lin2, TpvAlQueTranferir.mhb.Mesa)
+                        nxc(Lin2, TpvAlQueTranferir.Cabecera.Mesa)
                         ' When abnl holds, RelacionesPublicas is cleared on lines that are not
                         ' Entrada.
                         If AppConfiguration.abnl() AndAlso Not Lin2.Entrada Then
@@ -378,7 +378,7 @@ Partial Public Class OrderEntry
                             Monitor.__n204aba6ed3039360c2304cca(Lin2.Linea, LineasBarra(LineasBarra.Count - 1).LinDestino, Lin)
                         End If
 
-                        AppSettingsHolder.bdqb.bdqc.sct(CurrentOrder.mhb.IdWeblink, TpvAlQueTranferir.mhb.IdWeblink, Convert.ToInt32(CurrentOrder.mhb.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.mhb.Salon_Barra), Convert.ToInt32(CurrentOrder.mhb.Mesa), Convert.ToInt32(TpvAlQueTranferir.mhb.Mesa), Convert.ToInt32(Lin2.Linea), LineaWeblinkDestino)
+                        AppSettingsHolder.bdqb.bdqc.sct(CurrentOrder.Cabecera.IdWeblink, TpvAlQueTranferir.Cabecera.IdWeblink, Convert.ToInt32(CurrentOrder.Cabecera.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Salon_Barra), Convert.ToInt32(CurrentOrder.Cabecera.Mesa), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Mesa), Convert.ToInt32(Lin2.Linea), LineaWeblinkDestino)
                         ' The source row is removed only after the destination received it and the
                         ' weblink sync ran.
                         CurrentOrder.mli(Lin2)
@@ -404,15 +404,15 @@ Partial Public Class OrderEntry
                     AnyadirTiposDeIva_Desdoblados = True
                 End If
 
-                nxd(CurrentOrder, TpvAlQueTranferir.mhb.Mesa)
+                nxd(CurrentOrder, TpvAlQueTranferir.Cabecera.Mesa)
 
-                Dim Comensales As Decimal = TpvAlQueTranferir.mhb.Comensales + CurrentOrder.mhb.Comensales
+                Dim Comensales As Decimal = TpvAlQueTranferir.Cabecera.Comensales + CurrentOrder.Cabecera.Comensales
                 ' Tips add up; for example, 2.00 and 1.50 give 3.50.
-                Dim Propina As Decimal = TpvAlQueTranferir.mhb.Propina + CurrentOrder.mhb.Propina
+                Dim Propina As Decimal = TpvAlQueTranferir.Cabecera.Propina + CurrentOrder.Cabecera.Propina
 
                 ' 5.2 Traspaso del Recargo_Total y el Recargo_De_Pct.
 
-                Dim Recargo_De_Pct As Boolean = TpvAlQueTranferir.mhb.Recargo_De_Pct
+                Dim Recargo_De_Pct As Boolean = TpvAlQueTranferir.Cabecera.Recargo_De_Pct
                 Dim Recargo As Decimal
 
 
@@ -421,10 +421,10 @@ Partial Public Class OrderEntry
                 ' percentage. If still zero, the source's fixed total is used. For example,
                 ' destination 0 and rml 10 gives 10 %; rml 0 and source total 5 gives a fixed 5.
                 If Recargo_De_Pct Then
-                    Recargo = TpvAlQueTranferir.mhb.Recargo_Pct
+                    Recargo = TpvAlQueTranferir.Cabecera.Recargo_Pct
 
                 Else
-                    Recargo = TpvAlQueTranferir.mhb.Recargo_Total
+                    Recargo = TpvAlQueTranferir.Cabecera.Recargo_Total
                 End If
 
                 If bdSePuedePasarEl_Recargo_De_Propina AndAlso Recargo = 0 Then
@@ -453,17 +453,17 @@ Partial Public Class OrderEntry
                         Dto = CurrentOrder.mhb.Dto_Total
                     End If
                 Else
-                    If TpvAlQueTranferir.mhb.Dto_De_Pct Then
-                        Dto_De_Pct = TpvAlQueTranferir.mhb.Dto_De_Pct
-                        Dto = TpvAlQueTranferir.mhb.Dto_Pct
+                    If TpvAlQueTranferir.Cabecera.Dto_De_Pct Then
+                        Dto_De_Pct = TpvAlQueTranferir.Cabecera.Dto_De_Pct
+                        Dto = TpvAlQueTranferir.Cabecera.Dto_Pct
                     Else
-                        If TpvAlQueTranferir.mhb.Dto_Total > 0 Then
+                        If TpvAlQueTranferir.Cabecera.Dto_Total > 0 Then
                             If Not CurrentOrder.mhb.Dto_De_Pct AndAlso CurrentOrder.mhb.Dto_Total > 0 Then
-                                Dto_De_Pct = TpvAlQueTranferir.mhb.Dto_De_Pct
-                                Dto = CurrentOrder.mhb.Dto_Total + TpvAlQueTranferir.mhb.Dto_Total
+                                Dto_De_Pct = TpvAlQueTranferir.Cabecera.Dto_De_Pct
+                                Dto = CurrentOrder.Cabecera.Dto_Total + TpvAlQueTranferir.Cabecera.Dto_Total
                             Else
-                                Dto_De_Pct = TpvAlQueTranferir.mhb.Dto_De_Pct
-                                Dto = TpvAlQueTranferir.mhb.Dto_Total
+                                Dto_De_Pct = TpvAlQueTranferir.Cabecera.Dto_De_Pct
+                                Dto = TpvAlQueTranferir.Cabecera.Dto_Total
                             End If
                         End If
                     End If
@@ -509,11 +509,11 @@ Partial Public Class OrderEntry
                 Next
 
                 ' Covers are summed only after every line has moved. For example, 2 + 3 gives 5.
-                TpvAlQueTranferir.mqv(TpvAlQueTranferir.mhb.Comensales + CurrentOrder.mhb.Comensales)
+                TpvAlQueTranferir.mqv(TpvAlQueTranferir.Cabecera.Comensales + CurrentOrder.Cabecera.Comensales)
 
                 ' A negative line total flips the surcharge sign; for example, total -20 with
                 ' surcharge 5 stores -5.
-                If TpvAlQueTranferir.mhb.Total_Lineas < 0 Then
+                If TpvAlQueTranferir.Cabecera.Total_Lineas < 0 Then
                     Recargo = Recargo * -1
                 End If
                 TpvAlQueTranferir.mnx(Recargo, Recargo_De_Pct)
@@ -532,16 +532,16 @@ Partial Public Class OrderEntry
 
                 ' Each of these keeps the destination value when it is above zero; otherwise the
                 ' source value is used.
-                If TpvAlQueTranferir.mhb.Num_Comanda_Cocina <= 0 Then
-                    TpvAlQueTranferir.mhb.Num_Comanda_Cocina = CurrentOrder.mhb.Num_Comanda_Cocina
+                If TpvAlQueTranferir.Cabecera.Num_Comanda_Cocina <= 0 Then
+                    TpvAlQueTranferir.Cabecera.Num_Comanda_Cocina = CurrentOrder.Cabecera.Num_Comanda_Cocina
                 End If
 
-                If TpvAlQueTranferir.mhb.SuTurno <= 0 Then
-                    TpvAlQueTranferir.mhb.SuTurno = CurrentOrder.mhb.SuTurno
+                If TpvAlQueTranferir.Cabecera.SuTurno <= 0 Then
+                    TpvAlQueTranferir.Cabecera.SuTurno = CurrentOrder.Cabecera.SuTurno
                 End If
 
-                If TpvAlQueTranferir.mhb.NumeroReferenciaAnulaciones <= 0 Then
-                    TpvAlQueTranferir.mhb.NumeroReferenciaAnulaciones = CurrentOrder.mhb.NumeroReferenciaAnulaciones
+                If TpvAlQueTranferir.Cabecera.NumeroReferenciaAnulaciones <= 0 Then
+                    TpvAlQueTranferir.Cabecera.NumeroReferenciaAnulaciones = CurrentOrder.Cabecera.NumeroReferenciaAnulaciones
                 End If
 
                 If _orderType = ModTiposTpv.TiposComanda.Mesa Then
@@ -550,7 +550,7 @@ Partial Public Class OrderEntry
 
                 ' The whole-order weblink sync runs once, without line numbers, after all lines
                 ' moved.
-                AppSettingsHolder.bdqb.bdqc.sct(CurrentOrder.mhb.IdWeblink, TpvAlQueTranferir.mhb.IdWeblink, Convert.ToInt32(CurrentOrder.mhb.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.mhb.Salon_Barra), Convert.ToInt32(CurrentOrder.mhb.Mesa), Convert.ToInt32(TpvAlQueTranferir.mhb.Mesa))
+                AppSettingsHolder.bdqb.bdqc.sct(CurrentOrder.Cabecera.IdWeblink, TpvAlQueTranferir.Cabecera.IdWeblink, Convert.ToInt32(CurrentOrder.Cabecera.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Salon_Barra), Convert.ToInt32(CurrentOrder.Cabecera.Mesa), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Mesa))
 
             End If
 
@@ -583,7 +583,7 @@ Partial Public Class OrderEntry
                 Monitor.EnviarTraspasoLineas(CurrentOrder, TpvAlQueTranferir, WaiterRow, Lin, LineasBarra.ToArray)
 
                 ' mrf runs only when bcdm holds and no NumeroReferenciaAnulaciones is set.
-                If TpvAlQueTranferir.bcdm And (TpvAlQueTranferir.mhb.NumeroReferenciaAnulaciones <= 0) Then
+                If TpvAlQueTranferir.bcdm And (TpvAlQueTranferir.Cabecera.NumeroReferenciaAnulaciones <= 0) Then
                     TpvAlQueTranferir.mrf(SettingsHeaderValidator.blic())
                 End If
 

@@ -44,11 +44,11 @@ Partial Public Class OrderEntry
             If ((_orderType = 0) OrElse (_orderType = 1)) Then
                 If ouk(order) = False Then
                     MessageBoxError(String.Format(Traduc(9905) & vbCrLf + vbCrLf + Traduc(22691), zDecimales.bDecPrecioParaTotal(AppState.GeneralParams.ImporteMaximoFacturarComanda)), False, False)
-                ElseIf order.mhb.ComandaFacturada_Weblink Then
+                ElseIf order.Cabecera.ComandaFacturada_Weblink Then
                     MessageBoxError(Traduc(23155), False, False)
                 ElseIf ArticleSelection.IsEnabled Then
                     MessageBoxError(Traduc(9401), False, False)
-                ElseIf order.mhb.Regalo Then
+                ElseIf order.Cabecera.Regalo Then
                     MessageBoxError(Traduc(9402), False, False)
                 ElseIf order.bcfu Then
                     MessageBoxError(Traduc(13779), False, False)
@@ -159,7 +159,7 @@ Partial Public Class OrderEntry
                                                     finished = True
                                                     bolPuedeRealizarAccion = True
                                                 Else
-                                                    newOrder.CambiarClavePrincipal(newOrder.mhb.Tipo, OrderNumber, newTable, TerminalNumber)
+                                                    newOrder.CambiarClavePrincipal(newOrder.Cabecera.Tipo, OrderNumber, newTable, TerminalNumber)
                                                     ' mpt(1, -1) is applied only when the new table
                                                     ' differs from the current one.
                                                     If isSubtable AndAlso Not (newTable = _tableNumber) Then
@@ -168,7 +168,7 @@ Partial Public Class OrderEntry
                                                     newOrder.Grabar(False, True, True, True)
                                                     If linkTables Then owk(CInt(newTable), OrderNumber)
                                                     If Not isSubtable = True AndAlso order.bcdm = False Then amz.rbx(salon, reference, True)
-                                                    If Not linkTables Then owy(CInt(newTable), CInt(newOrder.mhb.Salon_Barra), True, 0)
+                                                    If Not linkTables Then owy(CInt(newTable), CInt(newOrder.Cabecera.Salon_Barra), True, 0)
                                                 End If
                                             Else
                                                 ' The new sub-table number is one above mpm. If mpm
@@ -250,11 +250,11 @@ Partial Public Class OrderEntry
             'REGION VALIDACIONES
             If ouk(order) = False Then
                 MessageBoxError(String.Format(Traduc(9905) & vbCrLf + vbCrLf + Traduc(22691), zDecimales.bDecPrecioParaTotal(AppState.GeneralParams.ImporteMaximoFacturarComanda)), False, False)
-            ElseIf order.mhb.ComandaFacturada_Weblink Then
+            ElseIf order.Cabecera.ComandaFacturada_Weblink Then
                 MessageBoxError(Traduc(23155), False, False)
             ElseIf ArticleSelection.IsEnabled Then
                 MessageBoxError(Traduc(9393), False, False)
-            ElseIf order.mhb.Regalo Then
+            ElseIf order.Cabecera.Regalo Then
                 MessageBoxError(Traduc(9394), False, False)
             ElseIf order.bcfu Then
                 MessageBoxError(Traduc(13778), False, False)
@@ -369,7 +369,7 @@ Partial Public Class OrderEntry
                                                 ' table, the lines go back into CurrentOrder through
                                                 ' mlo instead of being saved as a separate order.
                                                 If isSubtable = False OrElse newTable <> _tableNumber Then
-                                                    splitOrder.CambiarClavePrincipal(splitOrder.mhb.Tipo, OrderNumber, newTable, TerminalNumber)
+                                                    splitOrder.CambiarClavePrincipal(splitOrder.Cabecera.Tipo, OrderNumber, newTable, TerminalNumber)
                                                     ' mpt(1, -1) is applied only when the ticket lands
                                                     ' on a table other than the current one.
                                                     If Not (newTable = _tableNumber) Then
@@ -379,7 +379,7 @@ Partial Public Class OrderEntry
                                                 Else
                                                     For Each rwLinAct In splitOrder.Lin(1).Select
                                                         Dim row As CapaDatos.DsComandas.Comandas_LineasRow = rwLinAct
-                                                        CurrentOrder.mlo(splitOrder, row, splitOrder.mhb.IVA_Incluido, row.Codigo_IVA, row.IVA, row.Submesa)
+                                                        CurrentOrder.mlo(splitOrder, row, splitOrder.Cabecera.IVA_Incluido, row.Codigo_IVA, row.IVA, row.Submesa)
                                                     Next
                                                     Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
                                                 End If

@@ -24,7 +24,7 @@ Partial Public Class OrderEntry
         Dim PresupuestoSeriado As Boolean
         Dim numeroReferencia As Decimal
 
-        Dim tipoDocumento As TiposDocumento = CType(documento.guc.Tipo, TiposDocumento)
+        Dim tipoDocumento As TiposDocumento = CType(documento.Cabecera.Tipo, TiposDocumento)
 
         Select Case tipoDocumento
             Case TiposDocumento.Encargo
@@ -35,22 +35,22 @@ Partial Public Class OrderEntry
                 Return False
         End Select
 
-        If documento.guc.Rectificada Then
+        If documento.Cabecera.Rectificada Then
             MessageBoxError(Traduc(22712), False, False)
             Return False
         End If
 
-        If documento.guc.Abonado Then
+        If documento.Cabecera.Abonado Then
             MessageBoxError(Traduc(9320), False, False)
             Return False
         End If
 
-        If documento.guc.Total_Con_Propina > documento.bbca Then
+        If documento.Cabecera.Total_Con_Propina > documento.bbca Then
             MessageBoxError(Traduc(9321), False, False)
             Return False
         End If
 
-        If documento.guc.Total_Con_Propina < 0 Then
+        If documento.Cabecera.Total_Con_Propina < 0 Then
             MessageBoxError(Traduc(21945), False, False)
             Return False
         End If
@@ -60,12 +60,12 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If documento.guc.Num_Habitacion_Hotel.Trim <> "" Then
+        If documento.Cabecera.Num_Habitacion_Hotel.Trim <> "" Then
             MessageBoxError(Traduc(9323), False, False)
             Return False
         End If
 
-        If documento.guc.Tipo = TiposDocumento.Transferencia Then
+        If documento.Cabecera.Tipo = TiposDocumento.Transferencia Then
             MessageBoxError(Traduc(9324), False, False)
             Return False
         End If
@@ -100,7 +100,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If DocumentLookup.fpz(documento.guc.Serie, documento.guc.Numero).Item1 Then
+        If DocumentLookup.fpz(documento.Cabecera.Serie, documento.Cabecera.Numero).Item1 Then
             MessageBoxError(Traduc(22470), False, False)
             Return False
         End If
@@ -112,7 +112,7 @@ Partial Public Class OrderEntry
 
         ' This confirmation comes only after every rejection check, so the user is never asked
         ' about a document that will be refused.
-        If MessageBoxPregunta(String.Format(Traduc(9318), documento.guc.Numero_Documento), MessageBoxButtons.YesNo, DialogResult.Yes) <> DialogResult.Yes Then
+        If MessageBoxPregunta(String.Format(Traduc(9318), documento.Cabecera.Numero_Documento), MessageBoxButtons.YesNo, DialogResult.Yes) <> DialogResult.Yes Then
             Return False
         End If
 
@@ -172,8 +172,8 @@ Partial Public Class OrderEntry
         Dim perchas As New PerchaDataTable
 
         'Comprobamos si hay perchas asociadas al documento del día.
-        If documento.guc.Fecha = _sessionDate Then
-            perchas = CloakroomSettings.qql(documento.guc)
+        If documento.Cabecera.Fecha = _sessionDate Then
+            perchas = CloakroomSettings.qql(documento.Cabecera)
             If perchas.Count > 0 Then
                 Dim PerchaMsg As String
                 Select Case tipoDocumento
@@ -194,12 +194,12 @@ Partial Public Class OrderEntry
 
         ' An empty result from qfw keeps the original series. Moving to another series is allowed
         ' only if qhp accepts the header's series.
-        Dim serieFinal As String = ConfigContext.qfw(documento.guc.IVA_Incluido)
+        Dim serieFinal As String = ConfigContext.qfw(documento.Cabecera.IVA_Incluido)
         If serieFinal = "" Then
-            serieFinal = documento.guc.Serie
+            serieFinal = documento.Cabecera.Serie
         End If
 
-        If serieFinal <> documento.guc.Serie AndAlso Not ConfigContext.qhp(cabecera.DocumentSeries) Then
+        If serieFinal <> documento.Cabecera.Serie AndAlso Not ConfigContext.qhp(cabecera.DocumentSeries) Then
             MessageBoxError(String.Format(Traduc(21946), cabecera.DocumentSeries), False, False)
             Return False
         End If
@@ -261,7 +261,7 @@ Partial Public Class OrderEntry
 
         ' The drawer opens at most once, on the first payment whose method rlo accepts. It does
         ' not open at all when atfe is set and the credit note totals zero.
-        If Not (AppConfig.SessionSettings.atfe And abono.guc.Total_Con_Propina = 0) Then
+        If Not (AppConfig.SessionSettings.atfe And abono.Cabecera.Total_Con_Propina = 0) Then
             For Each rowPago As Documentos_PagosRow In abono.Lin(8).Select()
                 If _configuration.rlo(rowPago.Forma_Pago) Then
                     Dim sesion As New CashierSession(abono, Me)
@@ -273,38 +273,38 @@ Partial Public Class OrderEntry
 
         If _configuration.HasLoyalty Then
             If Loyalty.ProviderKind = LoyaltyProviderBase.ProviderMode.DojoCloud Then
-                If Not String.IsNullOrWhiteSpace(abono.guc.LoyaltyClientId) Then
+                If Not String.IsNullOrWhiteSpace(abono.Cabecera.LoyaltyClientId) Then
                     ' The task is not awaited, so the credit note goes on whatever the outcome of
                     ' the cloud points update.
-                    Task.WhenAll(New Task(Of (Boolean, String))() {Loyalty.Settings.fwb(abono.guc.Total_Con_Propina, CInt(abono.guc.Total_Puntos), abono.guc.LoyaltyClientId)})
+                    Task.WhenAll(New Task(Of (Boolean, String))() {Loyalty.Settings.fwb(abono.Cabecera.Total_Con_Propina, CInt(abono.Cabecera.Total_Puntos), abono.Cabecera.LoyaltyClientId)})
                 End If
-            ElseIf abono.guc.Codigo_Cliente > 0 Then
+            ElseIf abono.Cabecera.Codigo_Cliente > 0 Then
                 ' Delivery customers go through ClientEditor and the rest through
                 ' CustomerMaintenance. Both paths run the same steps.
-                If abono.guc.Servicio_Domicilio Then
-                    Dim Cliente As ClientEditor = ClientEditor.blal(abono.guc.Codigo_Cliente)
+                If abono.Cabecera.Servicio_Domicilio Then
+                    Dim Cliente As ClientEditor = ClientEditor.blal(abono.Cabecera.Codigo_Cliente)
                     If Cliente IsNot Nothing AndAlso Cliente.HayDatos() Then
-                        If abono.guc.Total_Puntos <> 0 OrElse abono.guc.Total_Puntos_Regalo <> 0 Then
+                        If abono.Cabecera.Total_Puntos <> 0 OrElse abono.Cabecera.Total_Puntos_Regalo <> 0 Then
                             Dim errPuntos As String = ""
                             ' The points sent are Total_Puntos minus Total_Puntos_Regalo, so 120
                             ' and 20 give 100. A failure is reported but does not stop the credit
                             ' note, and Puntos_Acumulados is read back either way.
-                            If Not ClientEditor.agol(Cliente.agok.Codigo, abono.guc.Total_Puntos - abono.guc.Total_Puntos_Regalo, _sessionDate, abono.guc.Terminal, errPuntos) Then
+                            If Not ClientEditor.agol(Cliente.agok.Codigo, abono.Cabecera.Total_Puntos - abono.Cabecera.Total_Puntos_Regalo, _sessionDate, abono.Cabecera.Terminal, errPuntos) Then
                                 MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
                             End If
                         End If
-                        abono.guc.Puntos_Acumulados = ClientEditor.agol(Cliente.agok.Codigo, String.Empty)
+                        abono.Cabecera.Puntos_Acumulados = ClientEditor.agol(Cliente.agok.Codigo, String.Empty)
                     End If
                 Else
-                    Dim Cliente As CustomerMaintenance = CustomerMaintenance.agla(abono.guc.Codigo_Cliente)
+                    Dim Cliente As CustomerMaintenance = CustomerMaintenance.agla(abono.Cabecera.Codigo_Cliente)
                     If Cliente IsNot Nothing AndAlso Cliente.HayDatos() Then
-                        If abono.guc.Total_Puntos <> 0 OrElse abono.guc.Total_Puntos_Regalo <> 0 Then
+                        If abono.Cabecera.Total_Puntos <> 0 OrElse abono.Cabecera.Total_Puntos_Regalo <> 0 Then
                             Dim errPuntos As String = ""
-                            If Not CustomerMaintenance.agju(Cliente.aghr.Codigo, abono.guc.Total_Puntos - abono.guc.Total_Puntos_Regalo, _sessionDate, abono.guc.Terminal, errPuntos) Then
+                            If Not CustomerMaintenance.agju(Cliente.aghr.Codigo, abono.Cabecera.Total_Puntos - abono.Cabecera.Total_Puntos_Regalo, _sessionDate, abono.Cabecera.Terminal, errPuntos) Then
                                 MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
                             End If
                         End If
-                        abono.guc.Puntos_Acumulados = CustomerMaintenance.agjs(Cliente.aghr.Codigo, String.Empty)
+                        abono.Cabecera.Puntos_Acumulados = CustomerMaintenance.agjs(Cliente.aghr.Codigo, String.Empty)
                     End If
                 End If
             End If
@@ -312,24 +312,24 @@ Partial Public Class OrderEntry
 
         'Saldo Monedero
         If impPagoTarjeta <> 0 Then
-            abono.guc.Saldo_Tarjeta = CardPaymentService.ajyq(estadoTarjeta, impAplicar, impPagoTarjeta, _sessionDate, abono.guc.Terminal, documento.guc)
+            abono.Cabecera.Saldo_Tarjeta = CardPaymentService.ajyq(estadoTarjeta, impAplicar, impPagoTarjeta, _sessionDate, abono.Cabecera.Terminal, documento.Cabecera)
         End If
 
         ' The field is cleared first so it stays empty unless the scale importer accepts this
         ' credit note.
-        abono.guc.CadenaBalanzaBDP = ""
+        abono.Cabecera.CadenaBalanzaBDP = ""
 
         If _scaleBarcodeSender IsNot Nothing AndAlso _scaleBarcodeSender.pth(abono) Then
             ' Example: TotalTax 12, credit note number 345 and terminal 7 give "12" & "000345" &
             ' "000007" & "0" = "120003450000070". PadLeft does not shorten values longer than six
             ' digits.
-            abono.guc.CadenaBalanzaBDP = _scaleBarcodeSender.TotalTax.ToString() & abono.guc.Numero.ToString().PadLeft(6, "0"c) & abono.guc.Terminal.ToString().PadLeft(6, "0"c) & "0"
+            abono.Cabecera.CadenaBalanzaBDP = _scaleBarcodeSender.TotalTax.ToString() & abono.Cabecera.Numero.ToString().PadLeft(6, "0"c) & abono.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
         End If
 
-        abono.guc.Inet_Ticket = 0
-        abono.guc.Inet_Clave = ""
-        abono.guc.Inet_Minutos = 0
-        abono.guc.Inet_Usuario = ""
+        abono.Cabecera.Inet_Ticket = 0
+        abono.Cabecera.Inet_Clave = ""
+        abono.Cabecera.Inet_Minutos = 0
+        abono.Cabecera.Inet_Usuario = ""
 
         Dim errorGrabar As String = SaveCreditDocument(abono, Nothing, impEntregado, impCambio, origenPuntos)
         If errorGrabar <> "" Then
@@ -352,7 +352,7 @@ Partial Public Class OrderEntry
             ShowNotice(Traduc(16138) & vbCrLf & vbCrLf & rsp, False)
         End If
 
-        TicketPrinter.agzx(abono.guc.Tipo, abono.guc.Total_Con_Propina, abono.guc.Cambio)
+        TicketPrinter.agzx(abono.Cabecera.Tipo, abono.Cabecera.Total_Con_Propina, abono.Cabecera.Cambio)
 
         If PresupuestoSeriado Then
             abono.gwp()
@@ -360,18 +360,18 @@ Partial Public Class OrderEntry
 
         DocumentLedger.ppc(abono)
 
-        Dim tipoAbono As TiposDocumento = CType(abono.guc.Tipo, TiposDocumento)
-        Dim numeroAbono As Integer = CInt(abono.guc.Numero)
+        Dim tipoAbono As TiposDocumento = CType(abono.Cabecera.Tipo, TiposDocumento)
+        Dim numeroAbono As Integer = CInt(abono.Cabecera.Numero)
         ' _lastSale is filled before _saleLineAdded is raised, since that handler receives its
         ' series, number and net.
         _lastSale._documentType = tipoAbono
-        _lastSale._series = abono.guc.Serie
+        _lastSale._series = abono.Cabecera.Serie
         _lastSale._number = numeroAbono
-        _lastSale._withholding = abono.guc.Terminal
-        _lastSale._net = abono.guc.Total_Con_Propina
-        _lastSale._vat = abono.guc.Importe_Entregado
-        _lastSale._surcharge = abono.guc.Cambio
-        _lastSale._gross = abono.guc.Numero_Articulos
+        _lastSale._withholding = abono.Cabecera.Terminal
+        _lastSale._net = abono.Cabecera.Total_Con_Propina
+        _lastSale._vat = abono.Cabecera.Importe_Entregado
+        _lastSale._surcharge = abono.Cabecera.Cambio
+        _lastSale._gross = abono.Cabecera.Numero_Articulos
 
         Dim lineaVenta As DocumentNumberedHandler = _saleLineAdded
         If lineaVenta IsNot Nothing Then
@@ -383,7 +383,7 @@ Partial Public Class OrderEntry
         ' Printing is skipped when atff is set and the total is zero. Tickets and cash register
         ' entries print only if the terminal prints tickets or the user agrees (default No). Other
         ' types always print.
-        If Not (AppConfig.enj.atff And abono.guc.Total_Con_Propina = 0) Then
+        If Not (AppConfig.enj.atff And abono.Cabecera.Total_Con_Propina = 0) Then
             If tipoAbono = TiposDocumento.Tiquet OrElse tipoAbono = TiposDocumento.RegistroCaja Then
                 If _configuration.TerminalSettings.Imprimir_Ticket OrElse MessageBoxPregunta(Traduc(13257), MessageBoxButtons.YesNo, DialogResult.No) = DialogResult.Yes Then
                     PrintDocument(abono, True, False, False, False, False, False, False)
@@ -400,7 +400,7 @@ Partial Public Class OrderEntry
         If LocalRegister IsNot Nothing Then
             Dim stmsg As String = ""
             ' A fiscal register failure is shown, but the credit note still counts as done.
-            If Not LocalRegister.agwv(abono.guc.Serie, abono.guc.Numero, abono.guc.Tipo, stmsg) Then
+            If Not LocalRegister.agwv(abono.Cabecera.Serie, abono.Cabecera.Numero, abono.Cabecera.Tipo, stmsg) Then
                 MessageBoxError(stmsg, False, False)
             End If
         End If
@@ -410,7 +410,7 @@ Partial Public Class OrderEntry
         RefreshPendingItems()
 
         ' Gift documents produce no cashier notices.
-        If Not abono.guc.Regalo Then
+        If Not abono.Cabecera.Regalo Then
             CashierNotices.pqw(CType(abono.Lin(8), Documentos_PagosDataTable), _configuration, False)
         End If
 
@@ -418,7 +418,7 @@ Partial Public Class OrderEntry
 
         Dim ventaTerminada As DocumentTotalsHandler = _saleCompleted
         If ventaTerminada IsNot Nothing Then
-            ventaTerminada.Invoke(CType(abono.guc.Tipo, TiposDocumento), abono.guc.Total_Con_Propina, abono.guc.Importe_Entregado, abono.guc.Cambio, abono.guc.Numero_Articulos)
+            ventaTerminada.Invoke(CType(abono.Cabecera.Tipo, TiposDocumento), abono.Cabecera.Total_Con_Propina, abono.Cabecera.Importe_Entregado, abono.Cabecera.Cambio, abono.Cabecera.Numero_Articulos)
         End If
 
         ScaleLock.BalanzaPC_Desbloquear(False)
@@ -437,12 +437,12 @@ Partial Public Class OrderEntry
         Dim puntosNuevos As Decimal = 0
         Dim puntosAnteriores As Decimal = 0
 
-        If documento.guc.Turno <> TerminalId Then
+        If documento.Cabecera.Turno <> TerminalId Then
             MessageBoxError(Traduc(9406), False, False)
             Return False
         End If
 
-        If documento.guc.Total_Con_Propina > documento.bbca Then
+        If documento.Cabecera.Total_Con_Propina > documento.bbca Then
             MessageBoxError(Traduc(9408), False, False)
             Return False
         End If
@@ -457,24 +457,24 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If documento.guc.Regalo Then
+        If documento.Cabecera.Regalo Then
             MessageBoxError(Traduc(9412), False, False)
             Return False
         End If
 
         ' Documents other than tickets and cash register entries can be redistributed only when
         ' they have no customer.
-        If documento.guc.Tipo <> TiposDocumento.Tiquet AndAlso documento.guc.Tipo <> TiposDocumento.RegistroCaja AndAlso documento.guc.Codigo_Cliente <> 0 Then
+        If documento.Cabecera.Tipo <> TiposDocumento.Tiquet AndAlso documento.Cabecera.Tipo <> TiposDocumento.RegistroCaja AndAlso documento.Cabecera.Codigo_Cliente <> 0 Then
             MessageBoxError(Traduc(9413), False, False)
             Return False
         End If
 
-        If documento.guc.Codigo_Cliente <> 0 AndAlso documento.bbcb Then
+        If documento.Cabecera.Codigo_Cliente <> 0 AndAlso documento.bbcb Then
             MessageBoxError(Traduc(21115), False, False)
             Return False
         End If
 
-        If documento.guc.Num_Habitacion_Hotel.Trim <> "" Then
+        If documento.Cabecera.Num_Habitacion_Hotel.Trim <> "" Then
             MessageBoxError(Traduc(9407), False, False)
             Return False
         End If
@@ -521,12 +521,12 @@ Partial Public Class OrderEntry
         ' cuentaPuntos is set on every branch. A Codigo_Cliente of 0 or less gets an anonymous
         ' account.
         Dim cuentaPuntos As SalesDocumentBase
-        If documento.guc.Codigo_Cliente <= 0 Then
+        If documento.Cabecera.Codigo_Cliente <= 0 Then
             cuentaPuntos = New AnonymousLoyaltyAccount()
-        ElseIf Not documento.guc.Servicio_Domicilio Then
-            cuentaPuntos = LoyaltyAccountFactory.xwn(documento.guc.Codigo_Cliente)
+        ElseIf Not documento.Cabecera.Servicio_Domicilio Then
+            cuentaPuntos = LoyaltyAccountFactory.xwn(documento.Cabecera.Codigo_Cliente)
         Else
-            cuentaPuntos = LoyaltyAccountFactory.xwo(documento.guc.Codigo_Cliente)
+            cuentaPuntos = LoyaltyAccountFactory.xwo(documento.Cabecera.Codigo_Cliente)
         End If
 
         ' copia holds the document as it was before gwk rewrites it. At the end, its payments
@@ -571,8 +571,8 @@ Partial Public Class OrderEntry
 
         ' Only the points tied to SurchargeAmount change. The old amount's points come off and the
         ' new amount's go on, so 50 before and 30 after shifts the total by -20.
-        documento.guc.Total_Puntos_Regalo += puntosNuevos - puntosAnteriores
-        documento.guc.Importe_Pago_Puntos = cabeceraNueva.SurchargeAmount
+        documento.Cabecera.Total_Puntos_Regalo += puntosNuevos - puntosAnteriores
+        documento.Cabecera.Importe_Pago_Puntos = cabeceraNueva.SurchargeAmount
 
         ' DojoCloud accounts are not adjusted here. A failed adjustment is reported but does not
         ' stop the redistribution.
@@ -580,17 +580,17 @@ Partial Public Class OrderEntry
             ' This is computed after Total_Puntos_Regalo has been adjusted, so it is the net
             ' change to send. Example: puntosAnteriores 50, Total_Puntos_Regalo 50 and
             ' puntosNuevos 30 give Total_Puntos_Regalo 30 and a difference of 20.
-            Dim diferenciaPuntos As Decimal = puntosAnteriores - documento.guc.Total_Puntos_Regalo
+            Dim diferenciaPuntos As Decimal = puntosAnteriores - documento.Cabecera.Total_Puntos_Regalo
             If diferenciaPuntos <> 0 Then
                 Dim errPuntos As String = ""
-                If Not cuentaPuntos.__nea6f85dce4c5411b8b16e510(diferenciaPuntos, _sessionDate, documento.guc.Terminal, errPuntos) Then
+                If Not cuentaPuntos.__nea6f85dce4c5411b8b16e510(diferenciaPuntos, _sessionDate, documento.Cabecera.Terminal, errPuntos) Then
                     MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
                 End If
             End If
         End If
 
-        documento.guc.Puntos_Acumulados = cuentaPuntos.__n468cfd579bb11aeaba5d5100(String.Empty)
-        documento.guc.Saldo_Tarjeta = 0
+        documento.Cabecera.Puntos_Acumulados = cuentaPuntos.__n468cfd579bb11aeaba5d5100(String.Empty)
+        documento.Cabecera.Saldo_Tarjeta = 0
 
         Dim vales As New List(Of VoucherPayment)
         Dim pagosExternos As New List(Of ExternalPayment)
@@ -602,25 +602,25 @@ Partial Public Class OrderEntry
             Dim tipoEspecial As TiposFPEspeciales = _configuration.rlb(pago.Forma_Pago, True)
             Select Case tipoEspecial
                 Case TiposFPEspeciales.Visa
-                    CardPaymentService.ajyv(pago.MetaInfo, documento.guc.Serie, documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha)
+                    CardPaymentService.ajyv(pago.MetaInfo, documento.Cabecera.Serie, documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha)
                     ' Saldo_Tarjeta was zeroed before the loop, so the first Visa payment sets the
                     ' card balance and later ones leave it alone.
-                    If documento.guc.Saldo_Tarjeta = 0 Then
-                        documento.guc.Saldo_Tarjeta = CardPaymentService.ajyy(pago.MetaInfo)
+                    If documento.Cabecera.Saldo_Tarjeta = 0 Then
+                        documento.Cabecera.Saldo_Tarjeta = CardPaymentService.ajyy(pago.MetaInfo)
                     End If
                 Case TiposFPEspeciales.Cheque
                     vale = VoucherPayment.rts(pago.MetaInfo)
                     If vale.HayDatos() Then
-                        vale.rtt(documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha, documento.guc.Serie)
+                        vale.rtt(documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha, documento.Cabecera.Serie)
                     End If
                 Case TiposFPEspeciales.Easypay
                     Dim valeCliente As VoucherPayment = VoucherPayment.rts(pago.MetaInfo)
                     If valeCliente.HayDatos() Then
-                        valeCliente.rts(documento.guc, vale)
+                        valeCliente.rts(documento.Cabecera, vale)
                         vales.Add(valeCliente)
                     End If
                 Case TiposFPEspeciales.Ecashd
-                    ExternalPayment.qip(pago.MetaInfo, documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha, documento.guc.Serie)
+                    ExternalPayment.qip(pago.MetaInfo, documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha, documento.Cabecera.Serie)
                 Case TiposFPEspeciales.Dkv
                     Dim pagoExterno As ExternalPayment = ExternalPayment.qip(pago.MetaInfo)
                     If pagoExterno.HayDatos() Then
@@ -628,14 +628,14 @@ Partial Public Class OrderEntry
                     End If
                 Case TiposFPEspeciales.TarjetaExterna
                     ' Only the first external card payment's IdPago is kept as the reference.
-                    If String.IsNullOrEmpty(documento.guc.Referencia_Visa) Then
-                        documento.guc.Referencia_Visa = pago.IdPago
+                    If String.IsNullOrEmpty(documento.Cabecera.Referencia_Visa) Then
+                        documento.Cabecera.Referencia_Visa = pago.IdPago
                     End If
                 ' Documents with a room number were refused at the start, so the first room charge
                 ' payment supplies the room that ChargeRoom uses after saving.
                 Case TiposFPEspeciales.CargoHabitacion
-                    If String.IsNullOrEmpty(documento.guc.Num_Habitacion_Hotel) Then
-                        documento.guc.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.bkcf(pago.MetaInfo).Item1
+                    If String.IsNullOrEmpty(documento.Cabecera.Num_Habitacion_Hotel) Then
+                        documento.Cabecera.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.bkcf(pago.MetaInfo).Item1
                     End If
             End Select
         Next
@@ -652,7 +652,7 @@ Partial Public Class OrderEntry
         ' applied. A room charge error is shown as a notice and does not stop the method.
         documento.Grabar(False, True, True, True)
 
-        Dim errorHabitacion As String = ChargeRoom(documento, documento.guc.Num_Habitacion_Hotel, distribuidor.mbi())
+        Dim errorHabitacion As String = ChargeRoom(documento, documento.Cabecera.Num_Habitacion_Hotel, distribuidor.mbi())
         If errorHabitacion <> "" Then
             ShowNotice(errorHabitacion, False)
         End If

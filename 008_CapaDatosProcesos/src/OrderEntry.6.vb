@@ -681,7 +681,7 @@ Partial Public Class OrderEntry
     currentTime = DateTime.Now
     ' The date comes from the order and the time from the clock. A line rung after midnight on an
     ' order opened earlier keeps the order's day.
-    line.Hora = New DateTime(order.mhb.Fecha.Year, order.mhb.Fecha.Month, order.mhb.Fecha.Day,
+    line.Hora = New DateTime(order.Cabecera.Fecha.Year, order.Cabecera.Fecha.Month, order.Cabecera.Fecha.Day,
                              currentTime.Hour, currentTime.Minute, currentTime.Second)
     line.Invitacion = priceCalculator.IsEatIn
     line.Motivo_Invitacion = priceCalculator.ProfileName

@@ -346,7 +346,7 @@ Partial Public Class OrderEntry
         Dim ahora As Date = Date.Now
         ' The date comes from the order header and the time from the clock. A line added at 00:15
         ' to an order dated the day before keeps the earlier date.
-        linea.Hora = New Date(order.Header.Fecha.Year, order.Header.Fecha.Month, order.Header.Fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
+        linea.Hora = New Date(order.Cabecera.Fecha.Year, order.Cabecera.Fecha.Month, order.Cabecera.Fecha.Day, ahora.Hour, ahora.Minute, ahora.Second)
         linea.Invitacion = False
         linea.Motivo_Invitacion = ""
         linea.Linea_Pax_Auto = False

@@ -400,7 +400,7 @@ Partial Public Class OrderEntry
                     Next
                 Next
                 Copia.moi()
-                If Copia.bcfb > Copia.mhb.Total_Con_Propina Then
+                If Copia.bcfb > Copia.Cabecera.Total_Con_Propina Then
                     Mensaje = Traducs.Traducs.Traduc(22457)
                     ' Text 22458 is used for one line. 22459 is appended in both cases.
                     If UnaLinea Then

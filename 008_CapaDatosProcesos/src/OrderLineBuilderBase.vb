@@ -101,10 +101,10 @@ Partial Public MustInherit Class OrderLineBuilderBase
             End If
             linComa = pOrden.Lin(1).NewRow
             Order2.InitializeLineRow(linComa)
-            linComa.Tipo = pOrden.Header.Tipo
-            linComa.Salon_Barra = pOrden.Header.Salon_Barra
-            linComa.Numero_Referencia = pOrden.Header.Numero_Referencia
-            linComa.Terminal = pOrden.Header.Terminal
+            linComa.Tipo = pOrden.Cabecera.Tipo
+            linComa.Salon_Barra = pOrden.Cabecera.Salon_Barra
+            linComa.Numero_Referencia = pOrden.Cabecera.Numero_Referencia
+            linComa.Terminal = pOrden.Cabecera.Terminal
             ' The next number is the highest line number already in table 1 plus 1. Lines added
             ' earlier in this loop count too.
             linComa.Linea = pOrden.Lineas_MaximoValorEntero(1, "") + 1
@@ -276,7 +276,7 @@ Partial Public MustInherit Class OrderLineBuilderBase
             Dim lHra As DateTime = Date.Now
             ' The date comes from the order header and the time from the clock, so the line time
             ' is not taken from a different day.
-            linComa.Hora = New Date(pOrden.Header.Fecha.Year, pOrden.Header.Fecha.Month, pOrden.Header.Fecha.Day, lHra.Hour, lHra.Minute, lHra.Second)
+            linComa.Hora = New Date(pOrden.Cabecera.Fecha.Year, pOrden.Cabecera.Fecha.Month, pOrden.Cabecera.Fecha.Day, lHra.Hour, lHra.Minute, lHra.Second)
             ' The price is captured here, before an invitation zeroes Precio further down.
             linComa.Precio_Teorico_Venta = linComa.Precio
             linComa.Uds_Proporcion = linComa.Unidades

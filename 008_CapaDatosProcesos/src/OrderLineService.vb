@@ -28,10 +28,10 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
 
     Dim RL As CapaDatos.DsComandas.Comandas_LineasRow = DirectCast(Cmd.Lin(1).NewRow, CapaDatos.DsComandas.Comandas_LineasRow)
     Order2.mqi(RL)
-    RL.Tipo = Cmd.mhb.Tipo
-    RL.Salon_Barra = Cmd.mhb.Salon_Barra
-    RL.Numero_Referencia = Cmd.mhb.Numero_Referencia
-    RL.Terminal = Cmd.mhb.Terminal
+    RL.Tipo = Cmd.Cabecera.Tipo
+    RL.Salon_Barra = Cmd.Cabecera.Salon_Barra
+    RL.Numero_Referencia = Cmd.Cabecera.Numero_Referencia
+    RL.Terminal = Cmd.Cabecera.Terminal
     ' The new line number is one above the current maximum, so numbers are not reused while higher
     ' lines remain.
     RL.Linea = Cmd.Lineas_MaximoValorEntero(1, "") + 1
@@ -112,7 +112,7 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
     Dim FH As Date = Date.Now
     ' The date comes from the order and only the time from the clock. An order dated the 3rd and
     ' served at 00:15 on the 4th gets 00:15 on the 3rd.
-    RL.Hora = New Date(Cmd.mhb.Fecha.Year, Cmd.mhb.Fecha.Month, Cmd.mhb.Fecha.Day, FH.Hour, FH.Minute, FH.Second)
+    RL.Hora = New Date(Cmd.Cabecera.Fecha.Year, Cmd.Cabecera.Fecha.Month, Cmd.Cabecera.Fecha.Day, FH.Hour, FH.Minute, FH.Second)
 
     RL.Precio_Teorico_Venta = RL.Precio
 

@@ -202,8 +202,8 @@ Partial Public Class DeliveryNoteInvoicer
                 ' Zero leaves the totals untouched. Otherwise the amount is added on top of what
                 ' gxo set: a Total_Con_Propina of 50.00 with 3.50 becomes 53.50.
                 If imp_prop <> 0 Then
-                    docActu.guc.Propina = imp_prop
-                    docActu.guc.Total_Con_Propina += imp_prop
+                    docActu.Cabecera.Propina = imp_prop
+                    docActu.Cabecera.Total_Con_Propina += imp_prop
                 End If
 
                 ' _lastIndex starts at -1 and points at the last filled slot. The five arrays are
@@ -215,49 +215,49 @@ Partial Public Class DeliveryNoteInvoicer
                 Else
                     ReDim Preserve tipos(estruct._lastIndex), estruct._invoiceNumbers(estruct._lastIndex), terminales(estruct._lastIndex), estruct._seriesNames(estruct._lastIndex), fechas(estruct._lastIndex)
                 End If
-                tipos(estruct._lastIndex) = docActu.guc.Tipo
-                estruct._invoiceNumbers(estruct._lastIndex) = docActu.guc.Numero
-                terminales(estruct._lastIndex) = docActu.guc.Terminal
-                estruct._seriesNames(estruct._lastIndex) = docActu.guc.Serie
-                fechas(estruct._lastIndex) = docActu.guc.Fecha
+                tipos(estruct._lastIndex) = docActu.Cabecera.Tipo
+                estruct._invoiceNumbers(estruct._lastIndex) = docActu.Cabecera.Numero
+                terminales(estruct._lastIndex) = docActu.Cabecera.Terminal
+                estruct._seriesNames(estruct._lastIndex) = docActu.Cabecera.Serie
+                fechas(estruct._lastIndex) = docActu.Cabecera.Fecha
 
                 ' Delivered amount, change and the header fields are set only when charging.
                 ' Because of the Exit For below, only the first note in sort order supplies the
                 ' header fields.
                 If estruct._printAfterSave Then
 
-                    docActu.guc.Importe_Entregado = importeEntregado
-                    docActu.guc.Cambio = cambio
+                    docActu.Cabecera.Importe_Entregado = importeEntregado
+                    docActu.Cabecera.Cambio = cambio
 
                     For Each rBit As Documentos_CabeceraRow In dtClientFinal
-                        docActu.guc.Turno = rBit.Turno
-                        docActu.guc.Mesa = rBit.Mesa
-                        docActu.guc.Salon = rBit.Salon
-                        docActu.guc.Empleado_Apertura = rBit.Empleado_Apertura
-                        docActu.guc.Empleado_Cierre = rBit.Empleado_Cierre
-                        docActu.guc.Origen_Comanda = rBit.Origen_Comanda
-                        docActu.guc.Hora_Apertura = rBit.Hora_Apertura
-                        docActu.guc.Hora_Cierre = rBit.Hora_Cierre
-                        docActu.guc.Comensales = rBit.Comensales
-                        docActu.guc.Num_Comanda_Cocina = rBit.Num_Comanda_Cocina
-                        docActu.guc.Numero_Articulos = rBit.Numero_Articulos
-                        docActu.guc.SuTurno = rBit.SuTurno
-                        docActu.guc.NumImpresiones_Comprobante = rBit.NumImpresiones_Comprobante
-                        docActu.guc.CodigoRecever = rBit.CodigoRecever
-                        docActu.guc.IdWeblink = rBit.IdWeblink
+                        docActu.Cabecera.Turno = rBit.Turno
+                        docActu.Cabecera.Mesa = rBit.Mesa
+                        docActu.Cabecera.Salon = rBit.Salon
+                        docActu.Cabecera.Empleado_Apertura = rBit.Empleado_Apertura
+                        docActu.Cabecera.Empleado_Cierre = rBit.Empleado_Cierre
+                        docActu.Cabecera.Origen_Comanda = rBit.Origen_Comanda
+                        docActu.Cabecera.Hora_Apertura = rBit.Hora_Apertura
+                        docActu.Cabecera.Hora_Cierre = rBit.Hora_Cierre
+                        docActu.Cabecera.Comensales = rBit.Comensales
+                        docActu.Cabecera.Num_Comanda_Cocina = rBit.Num_Comanda_Cocina
+                        docActu.Cabecera.Numero_Articulos = rBit.Numero_Articulos
+                        docActu.Cabecera.SuTurno = rBit.SuTurno
+                        docActu.Cabecera.NumImpresiones_Comprobante = rBit.NumImpresiones_Comprobante
+                        docActu.Cabecera.CodigoRecever = rBit.CodigoRecever
+                        docActu.Cabecera.IdWeblink = rBit.IdWeblink
 
-                        docActu.guc.IdMarketplace = rBit.IdMarketplace
-                        docActu.guc.Market = rBit.Market
-                        docActu.guc.MarketName = rBit.MarketName
+                        docActu.Cabecera.IdMarketplace = rBit.IdMarketplace
+                        docActu.Cabecera.Market = rBit.Market
+                        docActu.Cabecera.MarketName = rBit.MarketName
 
-                        docActu.guc.Comanda_Weblink = rBit.Comanda_Weblink
-                        docActu.guc.QrRecever = rBit.QrRecever
-                        docActu.guc.CodigoInformativo = rBit.CodigoInformativo
+                        docActu.Cabecera.Comanda_Weblink = rBit.Comanda_Weblink
+                        docActu.Cabecera.QrRecever = rBit.QrRecever
+                        docActu.Cabecera.CodigoInformativo = rBit.CodigoInformativo
 
-                        docActu.guc.LoyaltyClientId = rBit.LoyaltyClientId
-                        docActu.guc.LoyaltyDiscountsIds = rBit.LoyaltyDiscountsIds
+                        docActu.Cabecera.LoyaltyClientId = rBit.LoyaltyClientId
+                        docActu.Cabecera.LoyaltyDiscountsIds = rBit.LoyaltyDiscountsIds
 
-                        docActu.guc.VendedorNIF = rBit.VendedorNIF
+                        docActu.Cabecera.VendedorNIF = rBit.VendedorNIF
 
                         Exit For
                     Next
@@ -283,7 +283,7 @@ Partial Public Class DeliveryNoteInvoicer
                 Dim mensError As String = ""
                 ' A failed registration is shown and recorded, but the invoice stays saved and
                 ' processing goes on.
-                If Not FiscalRegistry.vri(docActu.guc.Serie, docActu.guc.Numero, mensError, True) Then
+                If Not FiscalRegistry.vri(docActu.Cabecera.Serie, docActu.Cabecera.Numero, mensError, True) Then
                     CapaUtil.zInterCU.MessageBoxOk(mensError, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
                     errores = errores & mensError
                 End If
@@ -297,7 +297,7 @@ Partial Public Class DeliveryNoteInvoicer
                         docActu.guv(pagos)
                         grabado = True
                         'hay que grabar el documento para que grabenp los pagos
-                        Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.guc.Serie, docActu.guc.Numero_Documento, pagos, docActu.guc.Codigo_Cliente, docActu.guc.Numero, docActu.guc.Empleado_Cierre)
+                        Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.Cabecera.Serie, docActu.Cabecera.Numero_Documento, pagos, docActu.Cabecera.Codigo_Cliente, docActu.Cabecera.Numero, docActu.Cabecera.Empleado_Cierre)
                         If ErrorUp <> "" Then
                             docActu.gvd()
                             CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
@@ -307,10 +307,10 @@ Partial Public Class DeliveryNoteInvoicer
                 End If
 
                 Dim Error_Puntos As String = ""
-                docActu.guc.Puntos_Acumulados = aigx(cliente.aghr.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, Error_Puntos)
+                docActu.Cabecera.Puntos_Acumulados = aigx(cliente.aghr.Codigo, docActu.Cabecera.Total_Puntos, docActu.Cabecera.Total_Puntos_Regalo, docActu.Cabecera.Terminal, docActu.Cabecera.Fecha, Error_Puntos)
                 If Error_Puntos <> "" Then errores = errores & Error_Puntos
 
-                CustomerMaintenance.agna(docActu.guc.Codigo_Cliente, "")
+                CustomerMaintenance.agna(docActu.Cabecera.Codigo_Cliente, "")
 
             Else
                 'lo recorremos para obtener los subclientes que contiene el mismo cliente
@@ -352,8 +352,8 @@ Partial Public Class DeliveryNoteInvoicer
                     docActu.gxn(_cobrosAlbaranes)
 
                     If imp_prop <> 0 Then
-                        docActu.guc.Propina = imp_prop
-                        docActu.guc.Total_Con_Propina += imp_prop
+                        docActu.Cabecera.Propina = imp_prop
+                        docActu.Cabecera.Total_Con_Propina += imp_prop
                     End If
 
                     'cada ticket que se genera, lo preparamos tambien para grabar la factura si fuera el caso
@@ -364,46 +364,46 @@ Partial Public Class DeliveryNoteInvoicer
                         ReDim Preserve tipos(estruct._lastIndex), estruct._invoiceNumbers(estruct._lastIndex), terminales(estruct._lastIndex), estruct._seriesNames(estruct._lastIndex), fechas(estruct._lastIndex)
                     End If
 
-                    tipos(estruct._lastIndex) = docActu.guc.Tipo
-                    estruct._invoiceNumbers(estruct._lastIndex) = docActu.guc.Numero
-                    terminales(estruct._lastIndex) = docActu.guc.Terminal
-                    estruct._seriesNames(estruct._lastIndex) = docActu.guc.Serie
-                    fechas(estruct._lastIndex) = docActu.guc.Fecha
+                    tipos(estruct._lastIndex) = docActu.Cabecera.Tipo
+                    estruct._invoiceNumbers(estruct._lastIndex) = docActu.Cabecera.Numero
+                    terminales(estruct._lastIndex) = docActu.Cabecera.Terminal
+                    estruct._seriesNames(estruct._lastIndex) = docActu.Cabecera.Serie
+                    fechas(estruct._lastIndex) = docActu.Cabecera.Fecha
 
                     If estruct._printAfterSave Then
 
-                        docActu.guc.Importe_Entregado = importeEntregado
-                        docActu.guc.Cambio = cambio
+                        docActu.Cabecera.Importe_Entregado = importeEntregado
+                        docActu.Cabecera.Cambio = cambio
 
                         For Each rBit As Documentos_CabeceraRow In dtClientFinal
-                            docActu.guc.Turno = rBit.Turno
-                            docActu.guc.Mesa = rBit.Mesa
-                            docActu.guc.Salon = rBit.Salon
-                            docActu.guc.Empleado_Apertura = rBit.Empleado_Apertura
-                            docActu.guc.Empleado_Cierre = rBit.Empleado_Cierre
-                            docActu.guc.Origen_Comanda = rBit.Origen_Comanda
-                            docActu.guc.Hora_Apertura = rBit.Hora_Apertura
-                            docActu.guc.Hora_Cierre = rBit.Hora_Cierre
-                            docActu.guc.Comensales = rBit.Comensales
-                            docActu.guc.Num_Comanda_Cocina = rBit.Num_Comanda_Cocina
-                            docActu.guc.Numero_Articulos = rBit.Numero_Articulos
-                            docActu.guc.SuTurno = rBit.SuTurno
-                            docActu.guc.NumImpresiones_Comprobante = rBit.NumImpresiones_Comprobante
-                            docActu.guc.CodigoRecever = rBit.CodigoRecever
-                            docActu.guc.IdWeblink = rBit.IdWeblink
+                            docActu.Cabecera.Turno = rBit.Turno
+                            docActu.Cabecera.Mesa = rBit.Mesa
+                            docActu.Cabecera.Salon = rBit.Salon
+                            docActu.Cabecera.Empleado_Apertura = rBit.Empleado_Apertura
+                            docActu.Cabecera.Empleado_Cierre = rBit.Empleado_Cierre
+                            docActu.Cabecera.Origen_Comanda = rBit.Origen_Comanda
+                            docActu.Cabecera.Hora_Apertura = rBit.Hora_Apertura
+                            docActu.Cabecera.Hora_Cierre = rBit.Hora_Cierre
+                            docActu.Cabecera.Comensales = rBit.Comensales
+                            docActu.Cabecera.Num_Comanda_Cocina = rBit.Num_Comanda_Cocina
+                            docActu.Cabecera.Numero_Articulos = rBit.Numero_Articulos
+                            docActu.Cabecera.SuTurno = rBit.SuTurno
+                            docActu.Cabecera.NumImpresiones_Comprobante = rBit.NumImpresiones_Comprobante
+                            docActu.Cabecera.CodigoRecever = rBit.CodigoRecever
+                            docActu.Cabecera.IdWeblink = rBit.IdWeblink
 
-                            docActu.guc.IdMarketplace = rBit.IdMarketplace
-                            docActu.guc.Market = rBit.Market
-                            docActu.guc.MarketName = rBit.MarketName
+                            docActu.Cabecera.IdMarketplace = rBit.IdMarketplace
+                            docActu.Cabecera.Market = rBit.Market
+                            docActu.Cabecera.MarketName = rBit.MarketName
 
-                            docActu.guc.Comanda_Weblink = rBit.Comanda_Weblink
-                            docActu.guc.QrRecever = rBit.QrRecever
-                            docActu.guc.CodigoInformativo = rBit.CodigoInformativo
+                            docActu.Cabecera.Comanda_Weblink = rBit.Comanda_Weblink
+                            docActu.Cabecera.QrRecever = rBit.QrRecever
+                            docActu.Cabecera.CodigoInformativo = rBit.CodigoInformativo
 
-                            docActu.guc.LoyaltyClientId = rBit.LoyaltyClientId
-                            docActu.guc.LoyaltyDiscountsIds = rBit.LoyaltyDiscountsIds
+                            docActu.Cabecera.LoyaltyClientId = rBit.LoyaltyClientId
+                            docActu.Cabecera.LoyaltyDiscountsIds = rBit.LoyaltyDiscountsIds
 
-                            docActu.guc.VendedorNIF = rBit.VendedorNIF
+                            docActu.Cabecera.VendedorNIF = rBit.VendedorNIF
 
                             Exit For
                         Next
@@ -422,13 +422,13 @@ Partial Public Class DeliveryNoteInvoicer
 
                     Dim MensError As String = ""
 
-                    If Not FiscalRegistry.vri(docActu.guc.Serie, docActu.guc.Numero, MensError, True) Then
+                    If Not FiscalRegistry.vri(docActu.Cabecera.Serie, docActu.Cabecera.Numero, MensError, True) Then
                         CapaUtil.zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
                         errores = errores & MensError
                     End If
 
                     Dim errorPtos As String = ""
-                    docActu.guc.Puntos_Acumulados = aigx(cliente.aghr.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, errorPtos)
+                    docActu.Cabecera.Puntos_Acumulados = aigx(cliente.aghr.Codigo, docActu.Cabecera.Total_Puntos, docActu.Cabecera.Total_Puntos_Regalo, docActu.Cabecera.Terminal, docActu.Cabecera.Fecha, errorPtos)
                     If errorPtos <> "" Then errores = errores & errorPtos
 
                     If estruct._printAfterSave Then
@@ -438,7 +438,7 @@ Partial Public Class DeliveryNoteInvoicer
                             grabado = True
                             'hay que grabar el documento para que grabe los pagos
 
-                            Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.guc.Serie, docActu.guc.Numero_Documento, pagos, docActu.guc.Codigo_Cliente, docActu.guc.Numero, docActu.guc.Empleado_Cierre)
+                            Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.Cabecera.Serie, docActu.Cabecera.Numero_Documento, pagos, docActu.Cabecera.Codigo_Cliente, docActu.Cabecera.Numero, docActu.Cabecera.Empleado_Cierre)
                             If ErrorUp <> "" Then
                                 docActu.gvd()
                                 CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
@@ -453,7 +453,7 @@ Partial Public Class DeliveryNoteInvoicer
                 cliente.Grabar(False, True, True, True)
                 docActu.gwp()
 
-                CustomerMaintenance.agna(docActu.guc.Codigo_Cliente, "")
+                CustomerMaintenance.agna(docActu.Cabecera.Codigo_Cliente, "")
 
             End If
         Next 'Next de lista de clientes
