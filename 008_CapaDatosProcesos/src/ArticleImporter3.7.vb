@@ -127,53 +127,53 @@ Partial Public Class ArticleImporter3
                 Dim codigoTexto As String = terminal.akaw.Codigo.ToString("0")
                 Dim serieBarra As FiscalRegistry = New FiscalRegistry(True)
                 serieBarra.Nuevo(codigoTexto & "TB")
-                serieBarra.vrc.Descripcion = "T" & codigoTexto & " Facturas Simplificadas"
-                serieBarra.vrc.Descripcion_Abreviada = "T" & codigoTexto & "TB"
-                serieBarra.vrc.Tipo_Documento = 0
-                serieBarra.vrc.Diseno_Facturas = "TIBMAT040.DIS"
-                serieBarra.vrc.Serie_Inactiva = False
-                serieBarra.vrc.VendedorNIF = ""
+                serieBarra.RowSerie.Descripcion = "T" & codigoTexto & " Facturas Simplificadas"
+                serieBarra.RowSerie.Descripcion_Abreviada = "T" & codigoTexto & "TB"
+                serieBarra.RowSerie.Tipo_Documento = 0
+                serieBarra.RowSerie.Diseno_Facturas = "TIBMAT040.DIS"
+                serieBarra.RowSerie.Serie_Inactiva = False
+                serieBarra.RowSerie.VendedorNIF = ""
                 Dim serieMesa As FiscalRegistry = New FiscalRegistry(True)
                 serieMesa.Nuevo(codigoTexto & "TM")
-                serieMesa.vrc.Descripcion = "T" & codigoTexto & " Facturas Simplificadas Mesa"
-                serieMesa.vrc.Descripcion_Abreviada = "T" & codigoTexto & "TM"
-                serieMesa.vrc.Tipo_Documento = 0
-                serieMesa.vrc.Diseno_Facturas = "TIBMAT040.DIS"
-                serieMesa.vrc.Serie_Inactiva = False
-                serieMesa.vrc.VendedorNIF = ""
+                serieMesa.RowSerie.Descripcion = "T" & codigoTexto & " Facturas Simplificadas Mesa"
+                serieMesa.RowSerie.Descripcion_Abreviada = "T" & codigoTexto & "TM"
+                serieMesa.RowSerie.Tipo_Documento = 0
+                serieMesa.RowSerie.Diseno_Facturas = "TIBMAT040.DIS"
+                serieMesa.RowSerie.Serie_Inactiva = False
+                serieMesa.RowSerie.VendedorNIF = ""
                 ' When a is True, both new series start their document counters at 0. Otherwise
                 ' they continue from source fields 110 (bar) and 111 (table).
                 If a Then
-                    serieBarra.vrc.Contador_Documentos = 0
-                    serieMesa.vrc.Contador_Documentos = 0
+                    serieBarra.RowSerie.Contador_Documentos = 0
+                    serieMesa.RowSerie.Contador_Documentos = 0
                 Else
-                    serieBarra.vrc.Contador_Documentos = terminalFats.CampoDecimal(110, 0)
-                    serieMesa.vrc.Contador_Documentos = terminalFats.CampoDecimal(111, 0)
+                    serieBarra.RowSerie.Contador_Documentos = terminalFats.CampoDecimal(110, 0)
+                    serieMesa.RowSerie.Contador_Documentos = terminalFats.CampoDecimal(111, 0)
                 End If
-                serieBarra.vrc.Contador_TicketsAgrupados = 0
-                serieMesa.vrc.Contador_TicketsAgrupados = 0
-                serieBarra.vrc.Serie_Inactiva = False
-                serieMesa.vrc.Serie_Inactiva = False
-                serieBarra.vrc.VendedorNIF = ""
-                serieMesa.vrc.VendedorNIF = ""
+                serieBarra.RowSerie.Contador_TicketsAgrupados = 0
+                serieMesa.RowSerie.Contador_TicketsAgrupados = 0
+                serieBarra.RowSerie.Serie_Inactiva = False
+                serieMesa.RowSerie.Serie_Inactiva = False
+                serieBarra.RowSerie.VendedorNIF = ""
+                serieMesa.RowSerie.VendedorNIF = ""
                 ' If any of these configuration checks is true, VAT is always marked as included
                 ' and source field 4 is ignored.
                 If AppConfiguration.abod() OrElse AppConfiguration.aboa() OrElse AppConfiguration.aboe() OrElse AppConfiguration.IsPackageFeatureEnabled() Then
-                    serieBarra.vrc.Iva_Incluido = True
+                    serieBarra.RowSerie.Iva_Incluido = True
                 Else
-                    serieBarra.vrc.Iva_Incluido = terminalFats.CampoLogico(4)
+                    serieBarra.RowSerie.Iva_Incluido = terminalFats.CampoLogico(4)
                 End If
-                serieBarra.vrc.IvaGeneral_IvaArticulo = terminalFats.CampoDecimal(5, 0)
-                serieBarra.vrc.Tipo_Iva = terminalFats.CampoCodigo(6, 0)
+                serieBarra.RowSerie.IvaGeneral_IvaArticulo = terminalFats.CampoDecimal(5, 0)
+                serieBarra.RowSerie.Tipo_Iva = terminalFats.CampoCodigo(6, 0)
                 ' The same configuration checks force VAT included for the table series,
                 ' overriding source field 7.
                 If AppConfiguration.abod() OrElse AppConfiguration.aboa() OrElse AppConfiguration.aboe() OrElse AppConfiguration.IsPackageFeatureEnabled() Then
-                    serieMesa.vrc.Iva_Incluido = True
+                    serieMesa.RowSerie.Iva_Incluido = True
                 Else
-                    serieMesa.vrc.Iva_Incluido = terminalFats.CampoLogico(7)
+                    serieMesa.RowSerie.Iva_Incluido = terminalFats.CampoLogico(7)
                 End If
-                serieMesa.vrc.IvaGeneral_IvaArticulo = terminalFats.CampoDecimal(8, 0)
-                serieMesa.vrc.Tipo_Iva = terminalFats.CampoCodigo(9, 0)
+                serieMesa.RowSerie.IvaGeneral_IvaArticulo = terminalFats.CampoDecimal(8, 0)
+                serieMesa.RowSerie.Tipo_Iva = terminalFats.CampoCodigo(9, 0)
                 ' The bar series is saved only if the terminal has a series row for movement type
                 ' 0. That row is then pointed at the saved series code.
                 serie = series.FindByTerminalTipoMovimiento(codigoTerminal, 0)
@@ -182,16 +182,16 @@ Partial Public Class ArticleImporter3
                     ' That is the only column corrected here. The log shows the source code from
                     ' field 6.
                     Do While Not serieBarra.Grabar(False, True, True, True)
-                        Dim nombreSerie = serieBarra.vrc.Serie
-                        For Each columna As DataColumn In serieBarra.vrc.GetColumnsInError
+                        Dim nombreSerie = serieBarra.RowSerie.Serie
+                        For Each columna As DataColumn In serieBarra.RowSerie.GetColumnsInError
                             Dim nombreColumna = columna.ColumnName
                             If nombreColumna = "Tipo_Iva" Then
-                                serieBarra.vrc.Tipo_Iva = 99
+                                serieBarra.RowSerie.Tipo_Iva = 99
                                 aitr(nombreSerie & " Código de Iva Tickets Barra: " & CStr(terminalFats.CampoCodigo(6, 0)) & " inexistente, se configurará código genérico 99", 1)
                             End If
                         Next
                     Loop
-                    serie.Serie = serieBarra.vrc.Serie
+                    serie.Serie = serieBarra.RowSerie.Serie
                 End If
                 serie = series.FindByTerminalTipoMovimiento(codigoTerminal, 1)
                 If serie IsNot Nothing Then
@@ -199,23 +199,23 @@ Partial Public Class ArticleImporter3
                     ' flag, VAT mode and VAT type, the table movement reuses the bar series and no
                     ' TM series is saved. The comparison uses serieBarra after any switch to VAT
                     ' code 99 above, so a corrected bar series rarely matches.
-                    If serieBarra.vrc.Contador_Documentos = serieMesa.vrc.Contador_Documentos And serieBarra.vrc.Iva_Incluido = serieMesa.vrc.Iva_Incluido AndAlso serieBarra.vrc.IvaGeneral_IvaArticulo = serieMesa.vrc.IvaGeneral_IvaArticulo AndAlso serieBarra.vrc.Tipo_Iva = serieMesa.vrc.Tipo_Iva Then
-                        serie.Serie = serieBarra.vrc.Serie
+                    If serieBarra.RowSerie.Contador_Documentos = serieMesa.RowSerie.Contador_Documentos And serieBarra.RowSerie.Iva_Incluido = serieMesa.RowSerie.Iva_Incluido AndAlso serieBarra.RowSerie.IvaGeneral_IvaArticulo = serieMesa.RowSerie.IvaGeneral_IvaArticulo AndAlso serieBarra.RowSerie.Tipo_Iva = serieMesa.RowSerie.Tipo_Iva Then
+                        serie.Serie = serieBarra.RowSerie.Serie
                     Else
                         ' This path is used only when the table settings differ from the bar
                         ' settings. The same VAT fallback to 99 applies, and the log quotes source
                         ' field 9.
                         Do While Not serieMesa.Grabar(False, True, True, True)
-                            Dim nombreSerie = serieMesa.vrc.Serie
-                            For Each columna As DataColumn In serieMesa.vrc.GetColumnsInError
+                            Dim nombreSerie = serieMesa.RowSerie.Serie
+                            For Each columna As DataColumn In serieMesa.RowSerie.GetColumnsInError
                                 Dim nombreColumna = columna.ColumnName
                                 If nombreColumna = "Tipo_Iva" Then
-                                    serieMesa.vrc.Tipo_Iva = 99
+                                    serieMesa.RowSerie.Tipo_Iva = 99
                                     aitr(nombreSerie & " Código de Iva Tickets Mesa: " & CStr(terminalFats.CampoCodigo(9, 0)) & " inexistente, se configurará código genérico 99", 1)
                                 End If
                             Next
                         Loop
-                        serie.Serie = serieMesa.vrc.Serie
+                        serie.Serie = serieMesa.RowSerie.Serie
                     End If
                 End If
                 terminal.akaw.Desactivar_Combinado_Auto = terminalFats.CampoLogico(12)

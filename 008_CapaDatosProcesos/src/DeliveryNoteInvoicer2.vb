@@ -347,9 +347,9 @@ Partial Public Class DeliveryNoteInvoicer2
                                 ReDim Preserve vNumCopiasFra(vIndice)
                             End If
 
-                            vNumFra(vIndice) = vCFiscal.Cabecera.Num_Factura
-                            vSerieFac(vIndice) = vCFiscal.Cabecera.Serie
-                            vFechaFac(vIndice) = vCFiscal.Cabecera.Fecha_Factura
+                            vNumFra(vIndice) = vCFiscal.RegistroFactura.Num_Factura
+                            vSerieFac(vIndice) = vCFiscal.RegistroFactura.Serie
+                            vFechaFac(vIndice) = vCFiscal.RegistroFactura.Fecha_Factura
                             vNumCopiasFra(vIndice) = vNumCopias
 
                             vCFiscal.Confirmada = False
@@ -480,9 +480,9 @@ Partial Public Class DeliveryNoteInvoicer2
                                     ReDim Preserve vNumCopiasFra(vIndice)
                                 End If
 
-                                vNumFra(vIndice) = vCFiscal.Cabecera.Num_Factura
-                                vSerieFac(vIndice) = vCFiscal.Cabecera.Serie
-                                vFechaFac(vIndice) = vCFiscal.Cabecera.Fecha_Factura
+                                vNumFra(vIndice) = vCFiscal.RegistroFactura.Num_Factura
+                                vSerieFac(vIndice) = vCFiscal.RegistroFactura.Serie
+                                vFechaFac(vIndice) = vCFiscal.RegistroFactura.Fecha_Factura
                                 vNumCopiasFra(vIndice) = vNumCopias
 
                                 vCFiscal.Confirmada = False
@@ -588,9 +588,9 @@ Partial Public Class DeliveryNoteInvoicer2
                                 ReDim Preserve vNumCopiasFra(vIndice)
                             End If
 
-                            vNumFra(vIndice) = vCFiscal.Cabecera.Num_Factura
-                            vSerieFac(vIndice) = vCFiscal.Cabecera.Serie
-                            vFechaFac(vIndice) = vCFiscal.Cabecera.Fecha_Factura
+                            vNumFra(vIndice) = vCFiscal.RegistroFactura.Num_Factura
+                            vSerieFac(vIndice) = vCFiscal.RegistroFactura.Serie
+                            vFechaFac(vIndice) = vCFiscal.RegistroFactura.Fecha_Factura
                             vNumCopiasFra(vIndice) = vNumCopias
 
                             vCFiscal.Confirmada = False

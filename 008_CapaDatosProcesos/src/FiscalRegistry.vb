@@ -6,6 +6,41 @@ Imports vb = Microsoft.VisualBasic
 Partial Public Class FiscalRegistry
     Inherits zMantenimiento
 
+#Region "Declaraciones"
+    Public RowSerie As DsSeriesTpv.SeriesTpvRow
+
+    ''' <summary>
+    ''' Set by the screen when it opens the series as a new record.
+    ''' </summary>
+    Public MasterNuevo As Boolean
+
+    ''' <summary>
+    ''' The tax-included flag and document type as read, to tell a change from the stored value.
+    ''' </summary>
+    Private IvaIncluidoInicial As Boolean
+    Private TipoDocumentoInicial As Integer
+
+    ''' <summary>
+    ''' ConIvasPGC links the series' accounting tax rows (Lin(1)).
+    ''' </summary>
+    Public Sub New(ByVal ConIvasPGC As Boolean)
+        MyBase.New(0)
+
+        Dim Ds As New DsSeriesTpv
+        EnlaceCabecera(Ds.SeriesTpv)
+        If ConIvasPGC Then EnlaceLineas(1, Ds.SeriesTpv_IvasPGC)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        RowSerie = DirectCast(dr, DsSeriesTpv.SeriesTpvRow)
+    End Sub
+
+    Protected Overrides Sub DespuesLeerDisco()
+        IvaIncluidoInicial = RowSerie.Iva_Incluido
+        TipoDocumentoInicial = Convert.ToInt32(RowSerie.Tipo_Documento)
+    End Sub
+#End Region
+
     ''' <summary>
     ''' The numeric values are compared against Convert.ToInt32 of Tipo_Documento, so they must stay
     ''' equal to the stored document type codes.

@@ -9,6 +9,35 @@ Partial Public Class NativeInvoiceDocument
     Inherits zMantenimiento
     Implements IDocumentoFiscalNativo, IPrintableDesign
 
+#Region "Declaraciones"
+    Public RegistroFactura As FacturasVenta_CabeceraRow
+
+    ''' <summary>
+    ''' The branch the invoice goes to, slots 1 to 12 in the order vCabeceras copies them: code,
+    ''' name, two address lines, postal code, town, province, e-mail, two phones, mobile, fax.
+    ''' </summary>
+    Public DatosDelegacion(12) As String
+
+    Public LlevaRecargo As Boolean
+    Public Confirmada As Boolean
+
+    ''' <summary>
+    ''' ConLineas links the invoice lines (Lin(1)), ConVencimientos the due dates (Lin(2)).
+    ''' </summary>
+    Public Sub New(ByVal ConLineas As Boolean, ByVal ConVencimientos As Boolean)
+        MyBase.New(0)
+
+        Dim Ds As New CapaDatos_Gestion.DsFacturasGestion
+        EnlaceCabecera(Ds.FacturasVenta_Cabecera)
+        If ConLineas Then EnlaceLineas(1, Ds.FacturasVenta_Lineas)
+        If ConVencimientos Then EnlaceLineas(2, Ds.FacturasVenta_Vto)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        RegistroFactura = DirectCast(dr, FacturasVenta_CabeceraRow)
+    End Sub
+#End Region
+
 #Region "Cabecera"
 
 

@@ -1395,7 +1395,7 @@ Partial Public Class OrderEntry
                 ' downgraded to delivery notes.
                 Dim pAvisoFactura As DocumentNumberedHandler = _saleLineAdded
                 If pAvisoFactura IsNot Nothing Then
-                    pAvisoFactura.Invoke(pFacturaNativa.Cabecera.Serie, CInt(pFacturaNativa.Cabecera.Num_Factura), pDocVenta.Item2.Cabecera.Total_Con_Propina)
+                    pAvisoFactura.Invoke(pFacturaNativa.RegistroFactura.Serie, CInt(pFacturaNativa.RegistroFactura.Num_Factura), pDocVenta.Item2.RegistroFactura.Total_Con_Propina)
                 End If
             End If
 
@@ -1538,7 +1538,7 @@ Partial Public Class OrderEntry
                         pTotalVenta = MantenimientoAlbaran.Albaran.Total_Albaran
                     End If
                     If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
-                        pTotalVenta = pFacturaNativa.Cabecera.Total_Factura
+                        pTotalVenta = pFacturaNativa.RegistroFactura.Total_Factura
                     End If
                     pEntregado = pDistribuidorPagos.ImporteEntregado
                     pCambio = pDistribuidorPagos.DueAmount
@@ -1595,7 +1595,7 @@ Partial Public Class OrderEntry
                 If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
                     pNumeroDocumentoFinal = "AL " & MantenimientoAlbaran.Albaran.Serie & "-" & MantenimientoAlbaran.Albaran.Num_Albaran.ToString()
                 Else
-                    pNumeroDocumentoFinal = "FR " & pFacturaNativa.Cabecera.Serie & "-" & pFacturaNativa.Cabecera.Num_Factura.ToString()
+                    pNumeroDocumentoFinal = "FR " & pFacturaNativa.RegistroFactura.Serie & "-" & pFacturaNativa.RegistroFactura.Num_Factura.ToString()
                 End If
                 pSerieDocumento = ""
                 pNumDocumento = 0

@@ -8,6 +8,77 @@ Partial Public Class SalesNoteMaintenance
     Inherits zMantenimiento
     Implements IPrintableDesign
 
+#Region "Declaraciones"
+    Public CabeceraActual As DsAlbaranesGestion.AlbaranesVenta_CabeceraRow
+    Public LineaActual As DsAlbaranesGestion.AlbaranesVenta_LineasRow
+
+    ''' <summary>
+    ''' The customer of the note, with its branches in Lin(3).
+    ''' </summary>
+    Public ClienteActual As CustomerMaintenance
+
+    ''' <summary>
+    ''' Raised when the header's price list changes on a note that already had one; the handler
+    ''' answers whether the lines are repriced.
+    ''' </summary>
+    Public Event ChangeTarifaInCab(ByRef CambiarPrecios As Boolean)
+
+    Private _SerieActual As DsSeries.SeriesRow
+    Private _GenerandoAlbaranLicencias As Boolean
+    Private _GenerandoAlbaranCarrito As Boolean
+    Private _GenerandoAlbaranProgramado As Boolean
+    Private _CopiandoComanda As Boolean
+    Private _AvisarStockNegativo As Boolean = True
+    Private _StockYaAvisado As Boolean
+    Private _ActualizandoPrecios As Boolean
+    Private _CabeceraGrabada As Boolean
+    Private _TarifaAnterior As Decimal
+    Private _TemporadaActiva As String = ""
+    Private _RegistrosCompletos As New List(Of String)
+    Private _CadenasAplicacion As New List(Of String)
+    Private _CadenasModulos As New List(Of String)
+
+    ''' <summary>
+    ''' ConLineas links the note lines (Lin(1)); ConSublineas the stock sub-lines (Lin(2)) and the
+    ''' size/colour sub-lines (Lin(3)).
+    ''' </summary>
+    Public Sub New(ByVal ConLineas As Boolean, ByVal ConSublineas As Boolean)
+        MyBase.New(0)
+
+        Dim Ds As New DsAlbaranesGestion
+        EnlaceCabecera(Ds.AlbaranesVenta_Cabecera)
+        If ConLineas Then EnlaceLineas(1, Ds.AlbaranesVenta_Lineas)
+        If ConSublineas Then
+            EnlaceLineas(2, Ds.AlbaranesVenta_SubLineas_Stock)
+            EnlaceLineas(3, Ds.AlbaranesVenta_Sublineas_TyC)
+        End If
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        CabeceraActual = DirectCast(dr, DsAlbaranesGestion.AlbaranesVenta_CabeceraRow)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoLineas(nTabla As Integer, ByRef dr As DataRow)
+        If nTabla = 1 Then LineaActual = DirectCast(dr, DsAlbaranesGestion.AlbaranesVenta_LineasRow)
+    End Sub
+
+    ''' <summary>
+    ''' The series row of the header's Serie, read again whenever the header's series changes.
+    ''' </summary>
+    Private ReadOnly Property SerieActual As DsSeries.SeriesRow
+        Get
+            If _SerieActual Is Nothing OrElse _SerieActual.Serie <> CabeceraActual.Serie Then
+                Dim Tabla As New DsSeries.SeriesDataTable
+                Dim Ta As New zTableAdapter
+                Ta.FillConParametros(Tabla, "*", "Series", "Serie = @Serie",
+                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", CabeceraActual.Serie)})
+                _SerieActual = If(Tabla.Rows.Count > 0, Tabla(0), Tabla.NewSeriesRow())
+            End If
+            Return _SerieActual
+        End Get
+    End Property
+#End Region
+
     ''' <summary>
     ''' Builds and saves one delivery note per distributor. Returns "" on success, or the first
     ''' error text. Notes already saved for earlier distributors stay saved when a later one fails.
