@@ -1388,6 +1388,17 @@ CREATE TABLE [dbo].[Caja_Lineas] (
 )
 GO
 
+CREATE TABLE [dbo].[Caja_LineasArqueo] (
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Fecha] datetime NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Turno] decimal(1, 0) NULL,
+    [FormaPago] decimal(2, 0) NULL,
+    [Importe] decimal(14, 5) NULL,
+    CONSTRAINT [PK_Caja_LineasArqueo] PRIMARY KEY ([Fecha], [Linea], [Terminal])
+)
+GO
+
 CREATE TABLE [dbo].[Caja_SubLineas] (
     [Terminal] decimal(5, 0) NOT NULL,
     [Fecha] datetime NOT NULL,
@@ -3938,6 +3949,28 @@ CREATE TABLE [dbo].[Documentos_LotesNSerie] (
     [Lote] varchar(255) NULL,
     [N_Serie] varchar(255) NULL,
     CONSTRAINT [PK_Documentos_LotesNSerie] PRIMARY KEY ([Linea], [Numero], [Serie], [Sublinea])
+)
+GO
+
+CREATE TABLE [dbo].[Documentos_Menus] (
+    [Serie] varchar(255) NOT NULL,
+    [Numero] decimal(8, 0) NOT NULL,
+    [Linea_Documentos] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Tipo] decimal(1, 0) NULL,
+    [Terminal] decimal(5, 0) NULL,
+    [Fecha] datetime NULL,
+    [PLU] decimal(13, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Total_Con_Rec_Dto] decimal(14, 5) NULL,
+    [Turno] decimal(1, 0) NULL,
+    [Invitacion] bit NULL,
+    [Personal] bit NULL,
+    [PLU_Principal] decimal(13, 0) NULL,
+    [Suplemento] decimal(14, 5) NULL,
+    [GUID_Item] binary(max) NULL,
+    CONSTRAINT [PK_Documentos_Menus] PRIMARY KEY ([Linea], [Linea_Documentos], [Numero], [Serie])
 )
 GO
 

@@ -4,6 +4,158 @@ Imports Traducs.Traducs
 Partial Public Class CashClosing
     Inherits CapaUtil.zMantenimiento
 
+#Region "Declaraciones"
+    ''' <summary>
+    ''' Concept codes of the cash lines (Caja_Lineas.Num_Concepto). 0 to 99 are the sales by
+    ''' payment method, 101 to 112 the cash-count concepts and 201 to 205 the cash movements. The
+    ''' named members are the same codes under the names the reports use.
+    ''' </summary>
+    Public Enum CashConcept
+        Fp000 = 0
+        Fp099 = 99
+        Fp101 = 101
+        Fp102 = 102
+        Fp103 = 103
+        Fp104 = 104
+        Fp105 = 105
+        Fp106 = 106
+        Fp107 = 107
+        Fp108 = 108
+        Fp109 = 109
+        Fp110 = 110
+        Fp111 = 111
+        Fp112 = 112
+        Fp201 = 201
+        Fp202 = 202
+        Fp203 = 203
+        Fp204 = 204
+        Fp205 = 205
+
+        FormaPagoInicial = Fp000
+        FormaPagoFinal = Fp099
+        PrimerMovimiento = Fp000
+        UltimoMovimiento = Fp099
+        Contado = Fp101
+        EFC = Fp101
+        RemesaA_cuenta = Fp102
+        CHE = Fp102
+        Credito = Fp103
+        DEP = Fp103
+        Cheque = Fp104
+        PRE = Fp104
+        Descuadre = Fp105
+        DEU = Fp105
+        Tarjeta = Fp106
+        TEF = Fp106
+        ContadoVoucher = Fp107
+        EFD = Fp107
+        Tesoreria = Fp108
+        ComandaBar = Fp109
+        CambioMoneda = Fp109
+        ComandaRestaurante = Fp110
+        Recuento = Fp111
+        Vale = Fp111
+        Bono = Fp112
+        EntradaCaja = Fp201
+        IngDepeRedondeo1 = Fp201
+        DepRed2 = Fp201
+        EntradaBanco = Fp202
+        IngDepeRedondeo2 = Fp202
+        SalidaCaja = Fp203
+        RetDepeRedondeo1 = Fp203
+        DepRed1 = Fp203
+        SalidaBanco = Fp204
+        RetDepeRedondeo2 = Fp204
+        EntradaVarios = Fp205
+        ImpresoraTickets = Fp205
+        DepRedMixto = Fp205
+    End Enum
+
+    Public Cabecera As CapaDatos.DsCaja.Caja_ArqueoRow
+
+    ''' <summary>
+    ''' Each flag links one line table: 1 cash lines, 2 their sub-lines, 3 the coin breakdown,
+    ''' 4 the cash-count lines. Every line table is keyed by Terminal and Fecha first, as the
+    ''' header is.
+    ''' </summary>
+    Public Sub New(ByVal ConLineas As Boolean, ByVal ConSubLineas As Boolean, ByVal ConDesgloseMoneda As Boolean, ByVal ConLineasArqueo As Boolean)
+        MyBase.New(0)
+
+        Dim Ds As New CapaDatos.DsCaja
+        EnlaceCabecera(Ds.Caja_Arqueo)
+        If ConLineas Then
+            Ds.Caja_Lineas.PrimaryKey = {Ds.Caja_Lineas.TerminalColumn, Ds.Caja_Lineas.FechaColumn, Ds.Caja_Lineas.LineaColumn}
+            EnlaceLineas(1, Ds.Caja_Lineas)
+        End If
+        If ConSubLineas Then
+            Ds.Caja_SubLineas.PrimaryKey = {Ds.Caja_SubLineas.TerminalColumn, Ds.Caja_SubLineas.FechaColumn, Ds.Caja_SubLineas.LineaColumn, Ds.Caja_SubLineas.SubLineaColumn}
+            EnlaceLineas(2, Ds.Caja_SubLineas)
+        End If
+        If ConDesgloseMoneda Then EnlaceLineas(3, Ds.Caja_DesgloseMoneda)
+        If ConLineasArqueo Then EnlaceLineas(4, Ds.Caja_LineasArqueo)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Cabecera = DirectCast(dr, CapaDatos.DsCaja.Caja_ArqueoRow)
+    End Sub
+
+    ''' <summary>
+    ''' Adds to Importe the cash lines of the given concepts, of shift Turno only when SoloTurno.
+    ''' Tipo 1 sums the inflows, 2 the outflows, any other value inflows minus outflows.
+    ''' </summary>
+    Public Sub SumarFormasPago(ByVal Turno As Integer, ByVal Conceptos() As CashConcept, ByVal SoloTurno As Boolean, ByVal Tipo As Decimal, ByRef Importe As Decimal)
+        For Each Concepto As CashConcept In Conceptos
+            SumarRangoFormasPago(Turno, Concepto, Concepto, SoloTurno, Tipo, Importe)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' As SumarFormasPago, for the concepts from Desde to Hasta, both included.
+    ''' </summary>
+    Public Sub SumarRangoFormasPago(ByVal Turno As Integer, ByVal Desde As CashConcept, ByVal Hasta As CashConcept, ByVal SoloTurno As Boolean, ByVal Tipo As Decimal, ByRef Importe As Decimal)
+        If Lin(1) Is Nothing Then Return
+
+        For Each R As CapaDatos.DsCaja.Caja_LineasRow In Lin(1).Select()
+            If R.IsNull("Num_Concepto") OrElse R.Num_Concepto < Desde OrElse R.Num_Concepto > Hasta Then Continue For
+            If SoloTurno AndAlso (R.IsNull("Turno") OrElse R.Turno <> Turno) Then Continue For
+
+            Dim Entrada As Decimal = If(R.IsNull("Importe_Entrada"), 0D, R.Importe_Entrada)
+            Dim Salida As Decimal = If(R.IsNull("Importe_Salida"), 0D, R.Importe_Salida)
+            Select Case Tipo
+                Case 1D
+                    Importe += Entrada
+                Case 2D
+                    Importe += Salida
+                Case Else
+                    Importe += Entrada - Salida
+            End Select
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' As SumarRangoFormasPago for the single concept of a deposit or rounding movement.
+    ''' </summary>
+    Public Sub LeerLineaDepeRedon(ByVal Turno As Integer, ByVal Concepto As CashConcept, ByVal SoloTurno As Boolean, ByVal Tipo As Decimal, ByRef Importe As Decimal)
+        SumarRangoFormasPago(Turno, Concepto, Concepto, SoloTurno, Tipo, Importe)
+    End Sub
+
+    ''' <summary>
+    ''' Reads the last cash day of the terminal: its date and active shift. False when the terminal
+    ''' has no cash day.
+    ''' </summary>
+    Public Shared Function ytp(ByVal Terminal As Integer, ByRef Fecha As Date, ByRef Turno As Integer) As Boolean
+        Dim Tabla As New CapaDatos.DsCaja.Caja_ArqueoDataTable
+        Dim Ta As New zTableAdapter
+        Ta.FillConParametros(Tabla, "TOP 1 *", "Caja_Arqueo", "Terminal = @Terminal",
+                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", Terminal)}, "Fecha DESC")
+        If Tabla.Rows.Count = 0 Then Return False
+
+        Fecha = Tabla(0).Fecha
+        Turno = If(Tabla(0).IsNull("Turno_Activo"), 0, CInt(Tabla(0).Turno_Activo))
+        Return True
+    End Function
+#End Region
+
 
     ''' <summary>
     ''' Impresiones automaticas de Arqueo

@@ -580,13 +580,13 @@ Partial Public Class DeliveryNoteFileImporter
                             End If
                             salesNote.Nuevo(series, newCode)
                             salesNote.ImportMode = True
-                            salesNote.Header.Codigo_Cliente = customerCode
-                            salesNote.Header.Representante = salesRepCode
-                            salesNote.Header.Almacen = headerWarehouse
-                            salesNote.Header.Aceptar_Credito_Superado = acceptCreditExceeded
-                            salesNote.Header.Forma_Pago = paymentForm
-                            salesNote.Header.Tarifa_Venta = priceListCode
-                            salesNote.Header.Fecha_Albaran = noteDate
+                            salesNote.CabeceraActual.Codigo_Cliente = customerCode
+                            salesNote.CabeceraActual.Representante = salesRepCode
+                            salesNote.CabeceraActual.Almacen = headerWarehouse
+                            salesNote.CabeceraActual.Aceptar_Credito_Superado = acceptCreditExceeded
+                            salesNote.CabeceraActual.Forma_Pago = paymentForm
+                            salesNote.CabeceraActual.Tarifa_Venta = priceListCode
+                            salesNote.CabeceraActual.Fecha_Albaran = noteDate
 
                             salesNote.RellenaNulosCabecera()
 
@@ -668,8 +668,8 @@ Partial Public Class DeliveryNoteFileImporter
                             Dim lineRow As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_LineasRow = salesNote.Lin(1).NewRow()
                             With lineRow
 
-                                .Serie = salesNote.Header.Serie
-                                .Num_Albaran = salesNote.Header.Num_Albaran
+                                .Serie = salesNote.CabeceraActual.Serie
+                                .Num_Albaran = salesNote.CabeceraActual.Num_Albaran
                                 .Linea = lineNumber
                                 .Almacen = lineWarehouse
                                 .Fecha = lineDate
@@ -769,8 +769,8 @@ Partial Public Class DeliveryNoteFileImporter
                             Dim subLineRow As CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_Sublineas_TyCRow = salesNote.Lin(3).NewRow()
                             With subLineRow
 
-                                .Serie = salesNote.Header.Serie
-                                .Num_Albaran = salesNote.Header.Num_Albaran
+                                .Serie = salesNote.CabeceraActual.Serie
+                                .Num_Albaran = salesNote.CabeceraActual.Num_Albaran
                                 .Linea = CInt(lineNumber)
                                 .Articulo = articleCode
                                 .D1 = firstId

@@ -166,7 +166,7 @@ Partial Public Class DocumentoVenta
         Cabecera.DevoluIVA_Id = ""
         Cabecera.DevoluIVA_Emitido = False
 
-        Cabecera.CadenaBalanzaRENVEREL = ""
+        Cabecera.CadenaBalanzaBDP = ""
         Cabecera.Inet_Ticket = 0
         Cabecera.Inet_Clave = ""
         Cabecera.Inet_Minutos = 0

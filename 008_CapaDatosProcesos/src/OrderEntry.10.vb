@@ -430,9 +430,9 @@ Partial Public Class OrderEntry
                                 ' to six digits, then a trailing 0. With TotalTax 125, Numero 42
                                 ' and Terminal 3 the result is 1250000420000030. PadLeft never
                                 ' truncates, so longer numbers make the string wider.
-                                creditNote.Cabecera.CadenaBalanzaRENVEREL = ""
+                                creditNote.Cabecera.CadenaBalanzaBDP = ""
                                 If _scaleBarcodeSender IsNot Nothing AndAlso _scaleBarcodeSender.pth(creditNote) Then
-                                    creditNote.Cabecera.CadenaBalanzaRENVEREL = _scaleBarcodeSender.TotalTax.ToString() & creditNote.Cabecera.Numero.ToString().PadLeft(6, "0"c) & creditNote.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
+                                    creditNote.Cabecera.CadenaBalanzaBDP = _scaleBarcodeSender.TotalTax.ToString() & creditNote.Cabecera.Numero.ToString().PadLeft(6, "0"c) & creditNote.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
                                 End If
                                 ' These are reset just before saving, whatever
                                 ' GenerarAbonoConLineas put in them.

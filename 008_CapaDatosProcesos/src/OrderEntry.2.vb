@@ -1211,17 +1211,17 @@ Partial Public Class OrderEntry
                 pDoc.Item2.Cabecera.Saldo_Tarjeta = CardPaymentService.ConsultarSaldo(CardPaymentService.CardTransactionState.Activa, pDoc.Item2.Cabecera.Codigo_Cliente)
             End If
 
-            pDoc.Item2.Cabecera.CadenaBalanzaRENVEREL = ""
+            pDoc.Item2.Cabecera.CadenaBalanzaBDP = ""
             If EsBalanzaEmisora Then
                 If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes OrElse eTipoDocumento = ModTiposTpv.TiposDocumento.Ticket Then
                     ' Built as the prefix, then the number padded to 6, then the terminal padded
                     ' to 6, then "0". Example: prefix 2, number 123, terminal 4 gives
                     ' "20001230000040".
-                    pDoc.Item2.Cabecera.CadenaBalanzaRENVEREL = _scaleBarcodeSender.Prefijo.ToString() &
+                    pDoc.Item2.Cabecera.CadenaBalanzaBDP = _scaleBarcodeSender.Prefijo.ToString() &
                         pDoc.Item2.Cabecera.Numero.ToString().PadLeft(6, "0"c) &
                         pDoc.Item2.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
                     If _scaleBarcodeSender.Enviar(pDoc.Item2) Then
-                        pDoc.Item2.Cabecera.CadenaBalanzaRENVEREL = _scaleBarcodeSender.Prefijo.ToString() &
+                        pDoc.Item2.Cabecera.CadenaBalanzaBDP = _scaleBarcodeSender.Prefijo.ToString() &
                             pDoc.Item2.Cabecera.Numero.ToString().PadLeft(6, "0"c) &
                             pDoc.Item2.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
                     End If

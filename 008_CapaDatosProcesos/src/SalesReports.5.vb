@@ -404,7 +404,7 @@ Partial Public Class SalesReports
                 ' date. Slot 0 of TotalesSintetico stays unused.
                 If R.Leer(dr.Terminal, dr.Fecha) Then
                     For x = 1 To 5
-                        R.yry(x, 0, 99, True, 2, TotalesSintetico(x))
+                        R.SumarRangoFormasPago(x, 0, 99, True, 2, TotalesSintetico(x))
                     Next
 
                     TotalSalidasF = TotalesSintetico(1) + TotalesSintetico(2) + TotalesSintetico(3) + TotalesSintetico(4) + TotalesSintetico(5)

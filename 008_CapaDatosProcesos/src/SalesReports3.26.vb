@@ -283,47 +283,47 @@ Partial Public Class SalesReports3
                 ' (Recuento) instead of cheques, slots 13 and 20 stay 0, and slot 11 is filled
                 ' only when abod is true.
                 If AppConfiguration.abnz() Then
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.ContadoVoucher}, True, 0D, dNumAperturas(10))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Tarjeta}, True, 0D, dNumAperturas(11))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Descuadre}, True, 0D, dNumAperturas(18))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Cheque}, True, 0D, dNumAperturas(12))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.RemesaA_cuenta}, True, 0D, dNumAperturas(13))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Credito}, True, 0D, dNumAperturas(20))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.ContadoVoucher}, True, 0D, dNumAperturas(10))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Tarjeta}, True, 0D, dNumAperturas(11))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Descuadre}, True, 0D, dNumAperturas(18))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Cheque}, True, 0D, dNumAperturas(12))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.RemesaA_cuenta}, True, 0D, dNumAperturas(13))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Credito}, True, 0D, dNumAperturas(20))
                 Else
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.ContadoVoucher}, True, 0D, dNumAperturas(10))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.ContadoVoucher}, True, 0D, dNumAperturas(10))
                     If AppConfiguration.abod() Then
-                        oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Tarjeta}, True, 0D, dNumAperturas(11))
+                        oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Tarjeta}, True, 0D, dNumAperturas(11))
                     End If
                     'RECUENTO
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Recuento}, True, 0D, dNumAperturas(12))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Descuadre}, True, 0D, dNumAperturas(18))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Recuento}, True, 0D, dNumAperturas(12))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Descuadre}, True, 0D, dNumAperturas(18))
                 End If
 
-                oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.Tarjeta, CashClosing.CashConcept.RemesaA_cuenta, CashClosing.CashConcept.Descuadre, CashClosing.CashConcept.ContadoVoucher, CashClosing.CashConcept.Cheque, CashClosing.CashConcept.Credito}, False, 0D, dNumAperturas(14))
+                oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.Tarjeta, CashClosing.CashConcept.RemesaA_cuenta, CashClosing.CashConcept.Descuadre, CashClosing.CashConcept.ContadoVoucher, CashClosing.CashConcept.Cheque, CashClosing.CashConcept.Credito}, False, 0D, dNumAperturas(14))
 
                 ' Slot 15 collects the results of the calls with 1D. Each later part goes through
                 ' dParcial and is added on.
-                oCierre.yry(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 1D, dNumAperturas(15))
-                oCierre.yry(iTurno, CashClosing.CashConcept.EntradaCaja, CashClosing.CashConcept.EntradaBanco, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 1D, dNumAperturas(15))
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.EntradaCaja, CashClosing.CashConcept.EntradaBanco, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.EntradaVarios, CashClosing.CashConcept.EntradaVarios, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.EntradaVarios, CashClosing.CashConcept.EntradaVarios, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.ComandaBar, CashClosing.CashConcept.ComandaBar, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.ComandaBar, CashClosing.CashConcept.ComandaBar, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.ComandaRestaurante, CashClosing.CashConcept.ComandaRestaurante, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.ComandaRestaurante, CashClosing.CashConcept.ComandaRestaurante, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.Bono, CashClosing.CashConcept.Bono, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.Bono, CashClosing.CashConcept.Bono, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
 
-                oCierre.yry(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 2D, dNumAperturas(16))
-                oCierre.yry(iTurno, CashClosing.CashConcept.SalidaCaja, CashClosing.CashConcept.SalidaBanco, True, 2D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 2D, dNumAperturas(16))
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.SalidaCaja, CashClosing.CashConcept.SalidaBanco, True, 2D, dParcial)
                 dNumAperturas(16) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.Tesoreria, CashClosing.CashConcept.Tesoreria, True, 2D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.Tesoreria, CashClosing.CashConcept.Tesoreria, True, 2D, dParcial)
                 dNumAperturas(16) += dParcial
                 ' The outflow total in slot 16 is negated so it is stored as a negative amount.
                 dNumAperturas(16) = dNumAperturas(16) * -1D

@@ -42,34 +42,34 @@ Partial Public Class SalesReports3
                 prmRstInt(8) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(5), fechaSel, TermSel, TurnoSel))
 
                 If AppConfiguration.ArqueoDetallado() Then
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.TEF}, True, 0, prmRst(11))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.DEU}, True, 0, prmRst(18))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.PRE}, True, 0, prmRst(12))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.CHE}, True, 0, prmRst(13))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.DEP}, True, 0, prmRst(20))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.TEF}, True, 0, prmRst(11))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.DEU}, True, 0, prmRst(18))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.PRE}, True, 0, prmRst(12))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.CHE}, True, 0, prmRst(13))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.DEP}, True, 0, prmRst(20))
                 Else
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))
                     If AppConfiguration.ArqueoConTarjeta() Then
-                        Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.TEF}, True, 0, prmRst(11))
+                        Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.TEF}, True, 0, prmRst(11))
                     End If
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.Vale}, True, 0, prmRst(12))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.DEU}, True, 0, prmRst(18))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.Vale}, True, 0, prmRst(12))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.DEU}, True, 0, prmRst(18))
                 End If
                 tipoTra = {CashClosing.CashConcept.EFC, CashClosing.CashConcept.TEF, CashClosing.CashConcept.CHE, CashClosing.CashConcept.DEU, CashClosing.CashConcept.EFD, CashClosing.CashConcept.PRE, CashClosing.CashConcept.DEP}
-                Caja.LeerLineaArqueo(TurnoSel, tipoTra, False, 0, prmRst(14))
+                Caja.SumarFormasPago(TurnoSel, tipoTra, False, 0, prmRst(14))
 
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 1, prmRst(15))
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.IngDepeRedondeo1, CashClosing.CashConcept.IngDepeRedondeo2, True, 1, imp)
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 1, prmRst(15))
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.IngDepeRedondeo1, CashClosing.CashConcept.IngDepeRedondeo2, True, 1, imp)
                 prmRst(15) += imp
                 imp = 0
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.ImpresoraTickets, CashClosing.CashConcept.ImpresoraTickets, True, 1, imp)
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.ImpresoraTickets, CashClosing.CashConcept.ImpresoraTickets, True, 1, imp)
                 prmRst(15) += imp
                 imp = 0
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.CambioMoneda, CashClosing.CashConcept.CambioMoneda, True, 1, imp)
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.CambioMoneda, CashClosing.CashConcept.CambioMoneda, True, 1, imp)
                 prmRst(15) += imp
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 2, prmRst(16))
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.RetDepeRedondeo1, CashClosing.CashConcept.RetDepeRedondeo2, True, 2, imp)
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 2, prmRst(16))
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.RetDepeRedondeo1, CashClosing.CashConcept.RetDepeRedondeo2, True, 2, imp)
                 prmRst(16) += imp
                 ' The sign is flipped only after the rounding withdrawals are added, so both
                 ' amounts are negated together.

@@ -15,6 +15,8 @@ Partial Public Class DsCaja
 
     Private tableCaja_SubLineas As Caja_SubLineasDataTable
 
+    Private tableCaja_LineasArqueo As Caja_LineasArqueoDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -52,6 +54,13 @@ Partial Public Class DsCaja
     Public ReadOnly Property Caja_SubLineas() As Caja_SubLineasDataTable
         Get
             Return Me.tableCaja_SubLineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Caja_LineasArqueo() As Caja_LineasArqueoDataTable
+        Get
+            Return Me.tableCaja_LineasArqueo
         End Get
     End Property
 
@@ -118,6 +127,12 @@ Partial Public Class DsCaja
                 Me.tableCaja_SubLineas.InitVars
             End If
         End If
+        Me.tableCaja_LineasArqueo = CType(MyBase.Tables("Caja_LineasArqueo"),Caja_LineasArqueoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCaja_LineasArqueo) Is Nothing) Then
+                Me.tableCaja_LineasArqueo.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -134,6 +149,8 @@ Partial Public Class DsCaja
         MyBase.Tables.Add(Me.tableCaja_Lineas)
         Me.tableCaja_SubLineas = New Caja_SubLineasDataTable()
         MyBase.Tables.Add(Me.tableCaja_SubLineas)
+        Me.tableCaja_LineasArqueo = New Caja_LineasArqueoDataTable()
+        MyBase.Tables.Add(Me.tableCaja_LineasArqueo)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -149,6 +166,8 @@ Partial Public Class DsCaja
     Public Delegate Sub Caja_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Caja_LineasRowChangeEvent)
 
     Public Delegate Sub Caja_SubLineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Caja_SubLineasRowChangeEvent)
+
+    Public Delegate Sub Caja_LineasArqueoRowChangeEventHandler(ByVal sender As Object, ByVal e As Caja_LineasArqueoRowChangeEvent)
 
     Partial Public Class Caja_DesgloseMonedaDataTable
 
@@ -2206,6 +2225,289 @@ Partial Public Class DsCaja
         End Sub
 
         Public ReadOnly Property Row() As Caja_SubLineasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class Caja_LineasArqueoDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Caja_LineasArqueoRow)
+
+        Private columnTerminal As Global.System.Data.DataColumn
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnTurno As Global.System.Data.DataColumn
+
+        Private columnFormaPago As Global.System.Data.DataColumn
+
+        Private columnImporte As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Caja_LineasArqueo"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property TurnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTurno
+            End Get
+        End Property
+
+        Public ReadOnly Property FormaPagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFormaPago
+            End Get
+        End Property
+
+        Public ReadOnly Property ImporteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImporte
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Caja_LineasArqueoRow
+            Get
+                Return CType(Me.Rows(index),Caja_LineasArqueoRow)
+            End Get
+        End Property
+
+        Public Event Caja_LineasArqueoRowChanging As Caja_LineasArqueoRowChangeEventHandler
+
+        Public Event Caja_LineasArqueoRowChanged As Caja_LineasArqueoRowChangeEventHandler
+
+        Public Event Caja_LineasArqueoRowDeleting As Caja_LineasArqueoRowChangeEventHandler
+
+        Public Event Caja_LineasArqueoRowDeleted As Caja_LineasArqueoRowChangeEventHandler
+
+        Public Overloads Sub AddCaja_LineasArqueoRow(ByVal row As Caja_LineasArqueoRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddCaja_LineasArqueoRow(ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Linea As Decimal, ByVal Turno As Decimal, ByVal FormaPago As Decimal, ByVal Importe As Decimal) As Caja_LineasArqueoRow
+            Dim rowCaja_LineasArqueoRow As Caja_LineasArqueoRow = CType(Me.NewRow,Caja_LineasArqueoRow)
+            Dim columnValuesArray() As Object = New Object() {Terminal, Fecha, Linea, Turno, FormaPago, Importe}
+            rowCaja_LineasArqueoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCaja_LineasArqueoRow)
+            Return rowCaja_LineasArqueoRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Caja_LineasArqueoDataTable = CType(MyBase.Clone,Caja_LineasArqueoDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Caja_LineasArqueoDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnTerminal = MyBase.Columns("Terminal")
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnTurno = MyBase.Columns("Turno")
+            Me.columnFormaPago = MyBase.Columns("FormaPago")
+            Me.columnImporte = MyBase.Columns("Importe")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTerminal)
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnTurno = New Global.System.Data.DataColumn("Turno", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTurno)
+            Me.columnFormaPago = New Global.System.Data.DataColumn("FormaPago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFormaPago)
+            Me.columnImporte = New Global.System.Data.DataColumn("Importe", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImporte)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTerminal, Me.columnFecha, Me.columnLinea}, true))
+            Me.columnTerminal.AllowDBNull = false
+            Me.columnFecha.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewCaja_LineasArqueoRow() As Caja_LineasArqueoRow
+            Return CType(Me.NewRow,Caja_LineasArqueoRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Caja_LineasArqueoRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Caja_LineasArqueoRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Caja_LineasArqueoRowChanged(Me, New Caja_LineasArqueoRowChangeEvent(CType(e.Row,Caja_LineasArqueoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Caja_LineasArqueoRowChanging(Me, New Caja_LineasArqueoRowChangeEvent(CType(e.Row,Caja_LineasArqueoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Caja_LineasArqueoRowDeleted(Me, New Caja_LineasArqueoRowChangeEvent(CType(e.Row,Caja_LineasArqueoRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Caja_LineasArqueoRowDeleting(Me, New Caja_LineasArqueoRowChangeEvent(CType(e.Row,Caja_LineasArqueoRow), e.Action))
+        End Sub
+
+        Public Sub RemoveCaja_LineasArqueoRow(ByVal row As Caja_LineasArqueoRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Caja_LineasArqueoRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableCaja_LineasArqueo As Caja_LineasArqueoDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableCaja_LineasArqueo = CType(Me.Table,Caja_LineasArqueoDataTable)
+        End Sub
+
+        Public Property Terminal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_LineasArqueo.TerminalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal' in table 'Caja_LineasArqueo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_LineasArqueo.TerminalColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_LineasArqueo.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'Caja_LineasArqueo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_LineasArqueo.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_LineasArqueo.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Caja_LineasArqueo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_LineasArqueo.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Turno() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_LineasArqueo.TurnoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Turno' in table 'Caja_LineasArqueo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_LineasArqueo.TurnoColumn) = value
+            End Set
+        End Property
+
+        Public Property FormaPago() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_LineasArqueo.FormaPagoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FormaPago' in table 'Caja_LineasArqueo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_LineasArqueo.FormaPagoColumn) = value
+            End Set
+        End Property
+
+        Public Property Importe() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_LineasArqueo.ImporteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Importe' in table 'Caja_LineasArqueo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_LineasArqueo.ImporteColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class Caja_LineasArqueoRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Caja_LineasArqueoRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Caja_LineasArqueoRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Caja_LineasArqueoRow
             Get
                 Return Me.eventRow
             End Get

@@ -6667,8 +6667,8 @@ Partial Public Class DsComandas
             Return rowComandas_ComentariosRow
         End Function
 
-        Public Function FindByLineaLinea_ComandasLinea_DesgloseNumero_ReferenciaSalon_BarraTerminalTipoTipo_Desglose(ByVal Linea As Decimal, ByVal Linea_Comandas As Decimal, ByVal Linea_Desglose As Decimal, ByVal Numero_Referencia As Decimal, ByVal Salon_Barra As Decimal, ByVal Terminal As Decimal, ByVal Tipo As Integer, ByVal Tipo_Desglose As Decimal) As Comandas_ComentariosRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Linea_Comandas, Linea_Desglose, Numero_Referencia, Salon_Barra, Terminal, Tipo, Tipo_Desglose}),Comandas_ComentariosRow)
+        Public Function FindByTipoSalon_BarraNumero_ReferenciaTerminalLinea_ComandasTipo_DesgloseLinea_DesgloseLinea(ByVal Tipo As Integer, ByVal Salon_Barra As Decimal, ByVal Numero_Referencia As Decimal, ByVal Terminal As Decimal, ByVal Linea_Comandas As Decimal, ByVal Tipo_Desglose As Decimal, ByVal Linea_Desglose As Decimal, ByVal Linea As Decimal) As Comandas_ComentariosRow
+            Return CType(Me.Rows.Find(New Object() {Tipo, Salon_Barra, Numero_Referencia, Terminal, Linea_Comandas, Tipo_Desglose, Linea_Desglose, Linea}),Comandas_ComentariosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -6721,7 +6721,7 @@ Partial Public Class DsComandas
             MyBase.Columns.Add(Me.columnUnidades)
             Me.columnGUID_Item = New Global.System.Data.DataColumn("GUID_Item", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGUID_Item)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnLinea_Comandas, Me.columnLinea_Desglose, Me.columnNumero_Referencia, Me.columnSalon_Barra, Me.columnTerminal, Me.columnTipo, Me.columnTipo_Desglose}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTipo, Me.columnSalon_Barra, Me.columnNumero_Referencia, Me.columnTerminal, Me.columnLinea_Comandas, Me.columnTipo_Desglose, Me.columnLinea_Desglose, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnLinea_Comandas.AllowDBNull = false
             Me.columnLinea_Desglose.AllowDBNull = false
@@ -7158,8 +7158,8 @@ Partial Public Class DsComandas
             Return rowComandas_FastfoodRow
         End Function
 
-        Public Function FindByLineaLinea_ComandaMitadNumero_ReferenciaSalon_BarraTerminalTipo(ByVal Linea As Decimal, ByVal Linea_Comanda As Decimal, ByVal Mitad As Decimal, ByVal Numero_Referencia As Decimal, ByVal Salon_Barra As Decimal, ByVal Terminal As Decimal, ByVal Tipo As Integer) As Comandas_FastfoodRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Linea_Comanda, Mitad, Numero_Referencia, Salon_Barra, Terminal, Tipo}),Comandas_FastfoodRow)
+        Public Function FindByTipoSalon_BarraNumero_ReferenciaTerminalLinea_ComandaMitadLinea(ByVal Tipo As Integer, ByVal Salon_Barra As Decimal, ByVal Numero_Referencia As Decimal, ByVal Terminal As Decimal, ByVal Linea_Comanda As Decimal, ByVal Mitad As Decimal, ByVal Linea As Decimal) As Comandas_FastfoodRow
+            Return CType(Me.Rows.Find(New Object() {Tipo, Salon_Barra, Numero_Referencia, Terminal, Linea_Comanda, Mitad, Linea}),Comandas_FastfoodRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -7224,7 +7224,7 @@ Partial Public Class DsComandas
             MyBase.Columns.Add(Me.columnComprobante_Emitido)
             Me.columnLinea_Aparcada = New Global.System.Data.DataColumn("Linea_Aparcada", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea_Aparcada)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnLinea_Comanda, Me.columnMitad, Me.columnNumero_Referencia, Me.columnSalon_Barra, Me.columnTerminal, Me.columnTipo}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTipo, Me.columnSalon_Barra, Me.columnNumero_Referencia, Me.columnTerminal, Me.columnLinea_Comanda, Me.columnMitad, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnLinea_Comanda.AllowDBNull = false
             Me.columnMitad.AllowDBNull = false
@@ -7664,8 +7664,8 @@ Partial Public Class DsComandas
             Return rowComandas_LotesNSerieRow
         End Function
 
-        Public Function FindByLineaNumero_ReferenciaSalon_BarraSublineaTerminalTipo(ByVal Linea As Decimal, ByVal Numero_Referencia As Decimal, ByVal Salon_Barra As Decimal, ByVal Sublinea As Decimal, ByVal Terminal As Decimal, ByVal Tipo As Integer) As Comandas_LotesNSerieRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Numero_Referencia, Salon_Barra, Sublinea, Terminal, Tipo}),Comandas_LotesNSerieRow)
+        Public Function FindByTipoSalon_BarraNumero_ReferenciaTerminalLineaSublinea(ByVal Tipo As Integer, ByVal Salon_Barra As Decimal, ByVal Numero_Referencia As Decimal, ByVal Terminal As Decimal, ByVal Linea As Decimal, ByVal Sublinea As Decimal) As Comandas_LotesNSerieRow
+            Return CType(Me.Rows.Find(New Object() {Tipo, Salon_Barra, Numero_Referencia, Terminal, Linea, Sublinea}),Comandas_LotesNSerieRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -7712,7 +7712,7 @@ Partial Public Class DsComandas
             MyBase.Columns.Add(Me.columnLote)
             Me.columnN_Serie = New Global.System.Data.DataColumn("N_Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnN_Serie)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnNumero_Referencia, Me.columnSalon_Barra, Me.columnSublinea, Me.columnTerminal, Me.columnTipo}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTipo, Me.columnSalon_Barra, Me.columnNumero_Referencia, Me.columnTerminal, Me.columnLinea, Me.columnSublinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnNumero_Referencia.AllowDBNull = false
             Me.columnSalon_Barra.AllowDBNull = false
@@ -8157,8 +8157,8 @@ Partial Public Class DsComandas
             Return rowComandas_MenusRow
         End Function
 
-        Public Function FindByLineaLinea_ComandaNumero_ReferenciaSalon_BarraTerminalTipo(ByVal Linea As Decimal, ByVal Linea_Comanda As Decimal, ByVal Numero_Referencia As Decimal, ByVal Salon_Barra As Decimal, ByVal Terminal As Decimal, ByVal Tipo As Integer) As Comandas_MenusRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Linea_Comanda, Numero_Referencia, Salon_Barra, Terminal, Tipo}),Comandas_MenusRow)
+        Public Function FindByTipoSalon_BarraNumero_ReferenciaTerminalLinea_ComandaLinea(ByVal Tipo As Integer, ByVal Salon_Barra As Decimal, ByVal Numero_Referencia As Decimal, ByVal Terminal As Decimal, ByVal Linea_Comanda As Decimal, ByVal Linea As Decimal) As Comandas_MenusRow
+            Return CType(Me.Rows.Find(New Object() {Tipo, Salon_Barra, Numero_Referencia, Terminal, Linea_Comanda, Linea}),Comandas_MenusRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -8238,7 +8238,7 @@ Partial Public Class DsComandas
             MyBase.Columns.Add(Me.columnLinea_Aparcada)
             Me.columnDescripcion_Cocina = New Global.System.Data.DataColumn("Descripcion_Cocina", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion_Cocina)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnLinea_Comanda, Me.columnNumero_Referencia, Me.columnSalon_Barra, Me.columnTerminal, Me.columnTipo}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTipo, Me.columnSalon_Barra, Me.columnNumero_Referencia, Me.columnTerminal, Me.columnLinea_Comanda, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnLinea_Comanda.AllowDBNull = false
             Me.columnNumero_Referencia.AllowDBNull = false
@@ -8830,8 +8830,8 @@ Partial Public Class DsComandas
             Return rowComandas_PacksRow
         End Function
 
-        Public Function FindByLineaLinea_ComandaNumero_ReferenciaSalon_BarraTerminalTipo(ByVal Linea As Decimal, ByVal Linea_Comanda As Decimal, ByVal Numero_Referencia As Decimal, ByVal Salon_Barra As Decimal, ByVal Terminal As Decimal, ByVal Tipo As Integer) As Comandas_PacksRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Linea_Comanda, Numero_Referencia, Salon_Barra, Terminal, Tipo}),Comandas_PacksRow)
+        Public Function FindByTipoSalon_BarraNumero_ReferenciaTerminalLinea_ComandaLinea(ByVal Tipo As Integer, ByVal Salon_Barra As Decimal, ByVal Numero_Referencia As Decimal, ByVal Terminal As Decimal, ByVal Linea_Comanda As Decimal, ByVal Linea As Decimal) As Comandas_PacksRow
+            Return CType(Me.Rows.Find(New Object() {Tipo, Salon_Barra, Numero_Referencia, Terminal, Linea_Comanda, Linea}),Comandas_PacksRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -8911,7 +8911,7 @@ Partial Public Class DsComandas
             MyBase.Columns.Add(Me.columnComprobante_Emitido)
             Me.columnLinea_Aparcada = New Global.System.Data.DataColumn("Linea_Aparcada", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea_Aparcada)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnLinea_Comanda, Me.columnNumero_Referencia, Me.columnSalon_Barra, Me.columnTerminal, Me.columnTipo}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTipo, Me.columnSalon_Barra, Me.columnNumero_Referencia, Me.columnTerminal, Me.columnLinea_Comanda, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnLinea_Comanda.AllowDBNull = false
             Me.columnNumero_Referencia.AllowDBNull = false
@@ -9451,8 +9451,8 @@ Partial Public Class DsComandas
             Return rowComandas_TratamientosRow
         End Function
 
-        Public Function FindByLineaLinea_ComandaNumero_ReferenciaSalon_BarraTerminalTipo(ByVal Linea As Decimal, ByVal Linea_Comanda As Decimal, ByVal Numero_Referencia As Decimal, ByVal Salon_Barra As Decimal, ByVal Terminal As Decimal, ByVal Tipo As Integer) As Comandas_TratamientosRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Linea_Comanda, Numero_Referencia, Salon_Barra, Terminal, Tipo}),Comandas_TratamientosRow)
+        Public Function FindByTipoSalon_BarraNumero_ReferenciaTerminalLinea_ComandaLinea(ByVal Tipo As Integer, ByVal Salon_Barra As Decimal, ByVal Numero_Referencia As Decimal, ByVal Terminal As Decimal, ByVal Linea_Comanda As Decimal, ByVal Linea As Decimal) As Comandas_TratamientosRow
+            Return CType(Me.Rows.Find(New Object() {Tipo, Salon_Barra, Numero_Referencia, Terminal, Linea_Comanda, Linea}),Comandas_TratamientosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -9511,7 +9511,7 @@ Partial Public Class DsComandas
             MyBase.Columns.Add(Me.columnComprobante_Emitido)
             Me.columnLinea_Aparcada = New Global.System.Data.DataColumn("Linea_Aparcada", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea_Aparcada)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnLinea_Comanda, Me.columnNumero_Referencia, Me.columnSalon_Barra, Me.columnTerminal, Me.columnTipo}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTipo, Me.columnSalon_Barra, Me.columnNumero_Referencia, Me.columnTerminal, Me.columnLinea_Comanda, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnLinea_Comanda.AllowDBNull = false
             Me.columnNumero_Referencia.AllowDBNull = false
@@ -9984,8 +9984,8 @@ Partial Public Class DsComandas
             Return rowComandas_PagosRow
         End Function
 
-        Public Function FindByLineaNumero_ReferenciaSalon_BarraTerminalTipo(ByVal Linea As Decimal, ByVal Numero_Referencia As Decimal, ByVal Salon_Barra As Decimal, ByVal Terminal As Decimal, ByVal Tipo As Integer) As Comandas_PagosRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Numero_Referencia, Salon_Barra, Terminal, Tipo}),Comandas_PagosRow)
+        Public Function FindByTipoSalon_BarraNumero_ReferenciaTerminalLinea(ByVal Tipo As Integer, ByVal Salon_Barra As Decimal, ByVal Numero_Referencia As Decimal, ByVal Terminal As Decimal, ByVal Linea As Decimal) As Comandas_PagosRow
+            Return CType(Me.Rows.Find(New Object() {Tipo, Salon_Barra, Numero_Referencia, Terminal, Linea}),Comandas_PagosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -10053,7 +10053,7 @@ Partial Public Class DsComandas
             MyBase.Columns.Add(Me.columnForma_Pago_Destino)
             Me.columnDevolucion = New Global.System.Data.DataColumn("Devolucion", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDevolucion)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnNumero_Referencia, Me.columnSalon_Barra, Me.columnTerminal, Me.columnTipo}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnTipo, Me.columnSalon_Barra, Me.columnNumero_Referencia, Me.columnTerminal, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnNumero_Referencia.AllowDBNull = false
             Me.columnSalon_Barra.AllowDBNull = false

@@ -5230,8 +5230,8 @@ Partial Public Class DsDocumentos
             Return rowDocumentos_PagosRow
         End Function
 
-        Public Function FindByLineaNumeroSerie(ByVal Linea As Decimal, ByVal Numero As Decimal, ByVal Serie As String) As Documentos_PagosRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Numero, Serie}),Documentos_PagosRow)
+        Public Function FindBySerieNumeroLinea(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea As Decimal) As Documentos_PagosRow
+            Return CType(Me.Rows.Find(New Object() {Serie, Numero, Linea}),Documentos_PagosRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -5299,7 +5299,7 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnOrigen)
             Me.columnDevolucion = New Global.System.Data.DataColumn("Devolucion", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDevolucion)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnNumero, Me.columnSerie}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie, Me.columnNumero, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnNumero.AllowDBNull = false
             Me.columnSerie.AllowDBNull = false
@@ -12393,8 +12393,8 @@ Partial Public Class DsDocumentos
             Return rowDocumentos_PacksRow
         End Function
 
-        Public Function FindByLineaLinea_DocumentosNumeroSerie(ByVal Linea As Decimal, ByVal Linea_Documentos As Decimal, ByVal Numero As Decimal, ByVal Serie As String) As Documentos_PacksRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Linea_Documentos, Numero, Serie}),Documentos_PacksRow)
+        Public Function FindBySerieNumeroLinea_DocumentosLinea(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea_Documentos As Decimal, ByVal Linea As Decimal) As Documentos_PacksRow
+            Return CType(Me.Rows.Find(New Object() {Serie, Numero, Linea_Documentos, Linea}),Documentos_PacksRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -12471,7 +12471,7 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnSumarPrecio)
             Me.columnGUID_Item = New Global.System.Data.DataColumn("GUID_Item", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGUID_Item)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnLinea_Documentos, Me.columnNumero, Me.columnSerie}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie, Me.columnNumero, Me.columnLinea_Documentos, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnLinea_Documentos.AllowDBNull = false
             Me.columnNumero.AllowDBNull = false
@@ -15172,6 +15172,26 @@ Partial Public Class DsDocumentos
     Partial Public Class VistaVentasTpvTycDataTable
         Inherits Global.System.Data.TypedTableBase(Of VistaVentasTpvTycRow)
 
+        Private columnPLU As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnTyCD1 As Global.System.Data.DataColumn
+
+        Private columnTyCD2 As Global.System.Data.DataColumn
+
+        Private columnTyCD3 As Global.System.Data.DataColumn
+
+        Private columnTodas_TyC As Global.System.Data.DataColumn
+
+        Private columnExpr1 As Global.System.Data.DataColumn
+
+        Private columnExpr2 As Global.System.Data.DataColumn
+
+        Private columnExpr3 As Global.System.Data.DataColumn
+
+        Private columnUnidades As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "VistaVentasTpvTyc"
@@ -15195,6 +15215,66 @@ Partial Public Class DsDocumentos
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property PLUColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPLU
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property TyCD1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTyCD1
+            End Get
+        End Property
+
+        Public ReadOnly Property TyCD2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTyCD2
+            End Get
+        End Property
+
+        Public ReadOnly Property TyCD3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTyCD3
+            End Get
+        End Property
+
+        Public ReadOnly Property Todas_TyCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTodas_TyC
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr1
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr2
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr3
+            End Get
+        End Property
+
+        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnidades
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -15232,9 +15312,39 @@ Partial Public Class DsDocumentos
         End Function
 
         Friend Sub InitVars()
+            Me.columnPLU = MyBase.Columns("PLU")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnTyCD1 = MyBase.Columns("TyCD1")
+            Me.columnTyCD2 = MyBase.Columns("TyCD2")
+            Me.columnTyCD3 = MyBase.Columns("TyCD3")
+            Me.columnTodas_TyC = MyBase.Columns("Todas_TyC")
+            Me.columnExpr1 = MyBase.Columns("Expr1")
+            Me.columnExpr2 = MyBase.Columns("Expr2")
+            Me.columnExpr3 = MyBase.Columns("Expr3")
+            Me.columnUnidades = MyBase.Columns("Unidades")
         End Sub
 
         Private Sub InitClass()
+            Me.columnPLU = New Global.System.Data.DataColumn("PLU", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPLU)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnTyCD1 = New Global.System.Data.DataColumn("TyCD1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTyCD1)
+            Me.columnTyCD2 = New Global.System.Data.DataColumn("TyCD2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTyCD2)
+            Me.columnTyCD3 = New Global.System.Data.DataColumn("TyCD3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTyCD3)
+            Me.columnTodas_TyC = New Global.System.Data.DataColumn("Todas_TyC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTodas_TyC)
+            Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr1)
+            Me.columnExpr2 = New Global.System.Data.DataColumn("Expr2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr2)
+            Me.columnExpr3 = New Global.System.Data.DataColumn("Expr3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr3)
+            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidades)
         End Sub
 
         Public Function NewVistaVentasTpvTycRow() As VistaVentasTpvTycRow
@@ -15283,6 +15393,148 @@ Partial Public Class DsDocumentos
             MyBase.New(rb)
             Me.tableVistaVentasTpvTyc = CType(Me.Table,VistaVentasTpvTycDataTable)
         End Sub
+
+        Public Property PLU() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.PLUColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PLU' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.PLUColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property TyCD1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.TyCD1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TyCD1' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.TyCD1Column) = value
+            End Set
+        End Property
+
+        Public Property TyCD2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.TyCD2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TyCD2' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.TyCD2Column) = value
+            End Set
+        End Property
+
+        Public Property TyCD3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.TyCD3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TyCD3' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.TyCD3Column) = value
+            End Set
+        End Property
+
+        Public Property Todas_TyC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.Todas_TyCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Todas_TyC' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.Todas_TyCColumn) = value
+            End Set
+        End Property
+
+        Public Property Expr1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.Expr1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr1' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.Expr1Column) = value
+            End Set
+        End Property
+
+        Public Property Expr2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.Expr2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr2' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.Expr2Column) = value
+            End Set
+        End Property
+
+        Public Property Expr3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.Expr3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr3' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.Expr3Column) = value
+            End Set
+        End Property
+
+        Public Property Unidades() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTpvTyc.UnidadesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unidades' in table 'VistaVentasTpvTyc' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTpvTyc.UnidadesColumn) = value
+            End Set
+        End Property
+
+        Public Function IsExpr1Null() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTpvTyc.Expr1Column)
+        End Function
+
+        Public Function IsExpr2Null() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTpvTyc.Expr2Column)
+        End Function
+
+        Public Function IsExpr3Null() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTpvTyc.Expr3Column)
+        End Function
     End Class
 
     Public Class VistaVentasTpvTycRowChangeEvent
@@ -15314,6 +15566,28 @@ Partial Public Class DsDocumentos
     Partial Public Class VistaVentasTicketsTyCDataTable
         Inherits Global.System.Data.TypedTableBase(Of VistaVentasTicketsTyCRow)
 
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnPLU As Global.System.Data.DataColumn
+
+        Private columnCodFamilia As Global.System.Data.DataColumn
+
+        Private columnCodSubfamilia As Global.System.Data.DataColumn
+
+        Private columnProveedor_Por_Defecto As Global.System.Data.DataColumn
+
+        Private columnNombre As Global.System.Data.DataColumn
+
+        Private columnExpr1 As Global.System.Data.DataColumn
+
+        Private columnExpr2 As Global.System.Data.DataColumn
+
+        Private columnTemporada As Global.System.Data.DataColumn
+
+        Private columnUnidades As Global.System.Data.DataColumn
+
+        Private columnTotal_Con_Rec_Dto As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "VistaVentasTicketsTyC"
@@ -15337,6 +15611,72 @@ Partial Public Class DsDocumentos
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property PLUColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPLU
+            End Get
+        End Property
+
+        Public ReadOnly Property CodFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property CodSubfamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodSubfamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property Proveedor_Por_DefectoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnProveedor_Por_Defecto
+            End Get
+        End Property
+
+        Public ReadOnly Property NombreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr1
+            End Get
+        End Property
+
+        Public ReadOnly Property Expr2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnExpr2
+            End Get
+        End Property
+
+        Public ReadOnly Property TemporadaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTemporada
+            End Get
+        End Property
+
+        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnidades
+            End Get
+        End Property
+
+        Public ReadOnly Property Total_Con_Rec_DtoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotal_Con_Rec_Dto
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -15374,9 +15714,42 @@ Partial Public Class DsDocumentos
         End Function
 
         Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnPLU = MyBase.Columns("PLU")
+            Me.columnCodFamilia = MyBase.Columns("CodFamilia")
+            Me.columnCodSubfamilia = MyBase.Columns("CodSubfamilia")
+            Me.columnProveedor_Por_Defecto = MyBase.Columns("Proveedor_Por_Defecto")
+            Me.columnNombre = MyBase.Columns("Nombre")
+            Me.columnExpr1 = MyBase.Columns("Expr1")
+            Me.columnExpr2 = MyBase.Columns("Expr2")
+            Me.columnTemporada = MyBase.Columns("Temporada")
+            Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnTotal_Con_Rec_Dto = MyBase.Columns("Total_Con_Rec_Dto")
         End Sub
 
         Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnPLU = New Global.System.Data.DataColumn("PLU", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPLU)
+            Me.columnCodFamilia = New Global.System.Data.DataColumn("CodFamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodFamilia)
+            Me.columnCodSubfamilia = New Global.System.Data.DataColumn("CodSubfamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodSubfamilia)
+            Me.columnProveedor_Por_Defecto = New Global.System.Data.DataColumn("Proveedor_Por_Defecto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnProveedor_Por_Defecto)
+            Me.columnNombre = New Global.System.Data.DataColumn("Nombre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre)
+            Me.columnExpr1 = New Global.System.Data.DataColumn("Expr1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr1)
+            Me.columnExpr2 = New Global.System.Data.DataColumn("Expr2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnExpr2)
+            Me.columnTemporada = New Global.System.Data.DataColumn("Temporada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTemporada)
+            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnTotal_Con_Rec_Dto = New Global.System.Data.DataColumn("Total_Con_Rec_Dto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotal_Con_Rec_Dto)
         End Sub
 
         Public Function NewVistaVentasTicketsTyCRow() As VistaVentasTicketsTyCRow
@@ -15425,6 +15798,161 @@ Partial Public Class DsDocumentos
             MyBase.New(rb)
             Me.tableVistaVentasTicketsTyC = CType(Me.Table,VistaVentasTicketsTyCDataTable)
         End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Property PLU() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.PLUColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PLU' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.PLUColumn) = value
+            End Set
+        End Property
+
+        Public Property CodFamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.CodFamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodFamilia' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.CodFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property CodSubfamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.CodSubfamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodSubfamilia' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.CodSubfamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property Proveedor_Por_Defecto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.Proveedor_Por_DefectoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Proveedor_Por_Defecto' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.Proveedor_Por_DefectoColumn) = value
+            End Set
+        End Property
+
+        Public Property Nombre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.NombreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.NombreColumn) = value
+            End Set
+        End Property
+
+        Public Property Expr1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.Expr1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr1' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.Expr1Column) = value
+            End Set
+        End Property
+
+        Public Property Expr2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.Expr2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Expr2' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.Expr2Column) = value
+            End Set
+        End Property
+
+        Public Property Temporada() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.TemporadaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Temporada' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.TemporadaColumn) = value
+            End Set
+        End Property
+
+        Public Property Unidades() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.UnidadesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unidades' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.UnidadesColumn) = value
+            End Set
+        End Property
+
+        Public Property Total_Con_Rec_Dto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaVentasTicketsTyC.Total_Con_Rec_DtoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Con_Rec_Dto' in table 'VistaVentasTicketsTyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaVentasTicketsTyC.Total_Con_Rec_DtoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNombreNull() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTicketsTyC.NombreColumn)
+        End Function
+
+        Public Function IsExpr1Null() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTicketsTyC.Expr1Column)
+        End Function
+
+        Public Function IsExpr2Null() As Boolean
+            Return Me.IsNull(Me.tableVistaVentasTicketsTyC.Expr2Column)
+        End Function
     End Class
 
     Public Class VistaVentasTicketsTyCRowChangeEvent
@@ -15681,8 +16209,8 @@ Partial Public Class DsDocumentos
             Return rowDocumentos_FastfoodRow
         End Function
 
-        Public Function FindByLineaLinea_DocumentosNumeroSerie(ByVal Linea As Decimal, ByVal Linea_Documentos As Decimal, ByVal Numero As Decimal, ByVal Serie As String) As Documentos_FastfoodRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Linea_Documentos, Numero, Serie}),Documentos_FastfoodRow)
+        Public Function FindBySerieNumeroLinea_DocumentosLinea(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea_Documentos As Decimal, ByVal Linea As Decimal) As Documentos_FastfoodRow
+            Return CType(Me.Rows.Find(New Object() {Serie, Numero, Linea_Documentos, Linea}),Documentos_FastfoodRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -15762,7 +16290,7 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnUds_Fastfood)
             Me.columnGUID_Item = New Global.System.Data.DataColumn("GUID_Item", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnGUID_Item)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnLinea_Documentos, Me.columnNumero, Me.columnSerie}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie, Me.columnNumero, Me.columnLinea_Documentos, Me.columnLinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnLinea_Documentos.AllowDBNull = false
             Me.columnNumero.AllowDBNull = false
@@ -16276,8 +16804,8 @@ Partial Public Class DsDocumentos
             Return rowDocumentos_LotesNSerieRow
         End Function
 
-        Public Function FindByLineaNumeroSerieSublinea(ByVal Linea As Decimal, ByVal Numero As Decimal, ByVal Serie As String, ByVal Sublinea As Decimal) As Documentos_LotesNSerieRow
-            Return CType(Me.Rows.Find(New Object() {Linea, Numero, Serie, Sublinea}),Documentos_LotesNSerieRow)
+        Public Function FindBySerieNumeroLineaSublinea(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Sublinea As Decimal) As Documentos_LotesNSerieRow
+            Return CType(Me.Rows.Find(New Object() {Serie, Numero, Linea, Sublinea}),Documentos_LotesNSerieRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -16327,7 +16855,7 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnLote)
             Me.columnN_Serie = New Global.System.Data.DataColumn("N_Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnN_Serie)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnLinea, Me.columnNumero, Me.columnSerie, Me.columnSublinea}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie, Me.columnNumero, Me.columnLinea, Me.columnSublinea}, true))
             Me.columnLinea.AllowDBNull = false
             Me.columnNumero.AllowDBNull = false
             Me.columnSerie.AllowDBNull = false
@@ -16568,6 +17096,34 @@ Partial Public Class DsDocumentos
 
         Private columnLinea_Documentos As Global.System.Data.DataColumn
 
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnTipo As Global.System.Data.DataColumn
+
+        Private columnTerminal As Global.System.Data.DataColumn
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnPLU As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnUnidades As Global.System.Data.DataColumn
+
+        Private columnTotal_Con_Rec_Dto As Global.System.Data.DataColumn
+
+        Private columnTurno As Global.System.Data.DataColumn
+
+        Private columnInvitacion As Global.System.Data.DataColumn
+
+        Private columnPersonal As Global.System.Data.DataColumn
+
+        Private columnPLU_Principal As Global.System.Data.DataColumn
+
+        Private columnSuplemento As Global.System.Data.DataColumn
+
+        Private columnGUID_Item As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "Documentos_Menus"
@@ -16607,6 +17163,90 @@ Partial Public Class DsDocumentos
         Public ReadOnly Property Linea_DocumentosColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnLinea_Documentos
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property TipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo
+            End Get
+        End Property
+
+        Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property PLUColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPLU
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnidades
+            End Get
+        End Property
+
+        Public ReadOnly Property Total_Con_Rec_DtoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTotal_Con_Rec_Dto
+            End Get
+        End Property
+
+        Public ReadOnly Property TurnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTurno
+            End Get
+        End Property
+
+        Public ReadOnly Property InvitacionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInvitacion
+            End Get
+        End Property
+
+        Public ReadOnly Property PersonalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPersonal
+            End Get
+        End Property
+
+        Public ReadOnly Property PLU_PrincipalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPLU_Principal
+            End Get
+        End Property
+
+        Public ReadOnly Property SuplementoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSuplemento
+            End Get
+        End Property
+
+        Public ReadOnly Property GUID_ItemColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGUID_Item
             End Get
         End Property
 
@@ -16657,6 +17297,20 @@ Partial Public Class DsDocumentos
             Me.columnSerie = MyBase.Columns("Serie")
             Me.columnNumero = MyBase.Columns("Numero")
             Me.columnLinea_Documentos = MyBase.Columns("Linea_Documentos")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnTipo = MyBase.Columns("Tipo")
+            Me.columnTerminal = MyBase.Columns("Terminal")
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnPLU = MyBase.Columns("PLU")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnTotal_Con_Rec_Dto = MyBase.Columns("Total_Con_Rec_Dto")
+            Me.columnTurno = MyBase.Columns("Turno")
+            Me.columnInvitacion = MyBase.Columns("Invitacion")
+            Me.columnPersonal = MyBase.Columns("Personal")
+            Me.columnPLU_Principal = MyBase.Columns("PLU_Principal")
+            Me.columnSuplemento = MyBase.Columns("Suplemento")
+            Me.columnGUID_Item = MyBase.Columns("GUID_Item")
         End Sub
 
         Private Sub InitClass()
@@ -16666,6 +17320,39 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnNumero)
             Me.columnLinea_Documentos = New Global.System.Data.DataColumn("Linea_Documentos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea_Documentos)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo)
+            Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTerminal)
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnPLU = New Global.System.Data.DataColumn("PLU", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPLU)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnTotal_Con_Rec_Dto = New Global.System.Data.DataColumn("Total_Con_Rec_Dto", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTotal_Con_Rec_Dto)
+            Me.columnTurno = New Global.System.Data.DataColumn("Turno", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTurno)
+            Me.columnInvitacion = New Global.System.Data.DataColumn("Invitacion", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInvitacion)
+            Me.columnPersonal = New Global.System.Data.DataColumn("Personal", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPersonal)
+            Me.columnPLU_Principal = New Global.System.Data.DataColumn("PLU_Principal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPLU_Principal)
+            Me.columnSuplemento = New Global.System.Data.DataColumn("Suplemento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSuplemento)
+            Me.columnGUID_Item = New Global.System.Data.DataColumn("GUID_Item", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGUID_Item)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnSerie, Me.columnNumero, Me.columnLinea_Documentos, Me.columnLinea}, true))
+            Me.columnSerie.AllowDBNull = false
+            Me.columnNumero.AllowDBNull = false
+            Me.columnLinea_Documentos.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
         End Sub
 
         Public Function NewDocumentos_MenusRow() As Documentos_MenusRow
@@ -16753,6 +17440,188 @@ Partial Public Class DsDocumentos
                 Me(Me.tableDocumentos_Menus.Linea_DocumentosColumn) = value
             End Set
         End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Tipo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.TipoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.TipoColumn) = value
+            End Set
+        End Property
+
+        Public Property Terminal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.TerminalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.TerminalColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Property PLU() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.PLUColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PLU' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.PLUColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Unidades() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.UnidadesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unidades' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.UnidadesColumn) = value
+            End Set
+        End Property
+
+        Public Property Total_Con_Rec_Dto() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.Total_Con_Rec_DtoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Total_Con_Rec_Dto' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.Total_Con_Rec_DtoColumn) = value
+            End Set
+        End Property
+
+        Public Property Turno() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.TurnoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Turno' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.TurnoColumn) = value
+            End Set
+        End Property
+
+        Public Property Invitacion() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.InvitacionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Invitacion' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.InvitacionColumn) = value
+            End Set
+        End Property
+
+        Public Property Personal() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.PersonalColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Personal' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.PersonalColumn) = value
+            End Set
+        End Property
+
+        Public Property PLU_Principal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.PLU_PrincipalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PLU_Principal' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.PLU_PrincipalColumn) = value
+            End Set
+        End Property
+
+        Public Property Suplemento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.SuplementoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Suplemento' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.SuplementoColumn) = value
+            End Set
+        End Property
+
+        Public Property GUID_Item() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Menus.GUID_ItemColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'GUID_Item' in table 'Documentos_Menus' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Menus.GUID_ItemColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class Documentos_MenusRowChangeEvent
@@ -16784,6 +17653,24 @@ Partial Public Class DsDocumentos
     Partial Public Class DocLinTyCImpresionAuxDataTable
         Inherits Global.System.Data.TypedTableBase(Of DocLinTyCImpresionAuxRow)
 
+        Private columnSerie As Global.System.Data.DataColumn
+
+        Private columnNumero As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnActivar_DefinicionTyC_1 As Global.System.Data.DataColumn
+
+        Private columnNombre_DefinicionTyC_1 As Global.System.Data.DataColumn
+
+        Private columnActivar_DefinicionTyC_2 As Global.System.Data.DataColumn
+
+        Private columnNombre_DefinicionTyC_2 As Global.System.Data.DataColumn
+
+        Private columnActivar_DefinicionTyC_3 As Global.System.Data.DataColumn
+
+        Private columnNombre_DefinicionTyC_3 As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DocLinTyCImpresionAux"
@@ -16807,6 +17694,60 @@ Partial Public Class DsDocumentos
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSerie
+            End Get
+        End Property
+
+        Public ReadOnly Property NumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumero
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Activar_DefinicionTyC_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActivar_DefinicionTyC_1
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_DefinicionTyC_1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_DefinicionTyC_1
+            End Get
+        End Property
+
+        Public ReadOnly Property Activar_DefinicionTyC_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActivar_DefinicionTyC_2
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_DefinicionTyC_2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_DefinicionTyC_2
+            End Get
+        End Property
+
+        Public ReadOnly Property Activar_DefinicionTyC_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActivar_DefinicionTyC_3
+            End Get
+        End Property
+
+        Public ReadOnly Property Nombre_DefinicionTyC_3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre_DefinicionTyC_3
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -16844,9 +17785,36 @@ Partial Public Class DsDocumentos
         End Function
 
         Friend Sub InitVars()
+            Me.columnSerie = MyBase.Columns("Serie")
+            Me.columnNumero = MyBase.Columns("Numero")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnActivar_DefinicionTyC_1 = MyBase.Columns("Activar_DefinicionTyC_1")
+            Me.columnNombre_DefinicionTyC_1 = MyBase.Columns("Nombre_DefinicionTyC_1")
+            Me.columnActivar_DefinicionTyC_2 = MyBase.Columns("Activar_DefinicionTyC_2")
+            Me.columnNombre_DefinicionTyC_2 = MyBase.Columns("Nombre_DefinicionTyC_2")
+            Me.columnActivar_DefinicionTyC_3 = MyBase.Columns("Activar_DefinicionTyC_3")
+            Me.columnNombre_DefinicionTyC_3 = MyBase.Columns("Nombre_DefinicionTyC_3")
         End Sub
 
         Private Sub InitClass()
+            Me.columnSerie = New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSerie)
+            Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumero)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnActivar_DefinicionTyC_1 = New Global.System.Data.DataColumn("Activar_DefinicionTyC_1", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActivar_DefinicionTyC_1)
+            Me.columnNombre_DefinicionTyC_1 = New Global.System.Data.DataColumn("Nombre_DefinicionTyC_1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_DefinicionTyC_1)
+            Me.columnActivar_DefinicionTyC_2 = New Global.System.Data.DataColumn("Activar_DefinicionTyC_2", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActivar_DefinicionTyC_2)
+            Me.columnNombre_DefinicionTyC_2 = New Global.System.Data.DataColumn("Nombre_DefinicionTyC_2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_DefinicionTyC_2)
+            Me.columnActivar_DefinicionTyC_3 = New Global.System.Data.DataColumn("Activar_DefinicionTyC_3", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActivar_DefinicionTyC_3)
+            Me.columnNombre_DefinicionTyC_3 = New Global.System.Data.DataColumn("Nombre_DefinicionTyC_3", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre_DefinicionTyC_3)
         End Sub
 
         Public Function NewDocLinTyCImpresionAuxRow() As DocLinTyCImpresionAuxRow
@@ -16895,6 +17863,123 @@ Partial Public Class DsDocumentos
             MyBase.New(rb)
             Me.tableDocLinTyCImpresionAux = CType(Me.Table,DocLinTyCImpresionAuxDataTable)
         End Sub
+
+        Public Property Serie() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Serie' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.SerieColumn) = value
+            End Set
+        End Property
+
+        Public Property Numero() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.NumeroColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Numero' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.NumeroColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Activar_DefinicionTyC_1() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.Activar_DefinicionTyC_1Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_DefinicionTyC_1' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.Activar_DefinicionTyC_1Column) = value
+            End Set
+        End Property
+
+        Public Property Nombre_DefinicionTyC_1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.Nombre_DefinicionTyC_1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_DefinicionTyC_1' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.Nombre_DefinicionTyC_1Column) = value
+            End Set
+        End Property
+
+        Public Property Activar_DefinicionTyC_2() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.Activar_DefinicionTyC_2Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_DefinicionTyC_2' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.Activar_DefinicionTyC_2Column) = value
+            End Set
+        End Property
+
+        Public Property Nombre_DefinicionTyC_2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.Nombre_DefinicionTyC_2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_DefinicionTyC_2' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.Nombre_DefinicionTyC_2Column) = value
+            End Set
+        End Property
+
+        Public Property Activar_DefinicionTyC_3() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.Activar_DefinicionTyC_3Column),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Activar_DefinicionTyC_3' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.Activar_DefinicionTyC_3Column) = value
+            End Set
+        End Property
+
+        Public Property Nombre_DefinicionTyC_3() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocLinTyCImpresionAux.Nombre_DefinicionTyC_3Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre_DefinicionTyC_3' in table 'DocLinTyCImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocLinTyCImpresionAux.Nombre_DefinicionTyC_3Column) = value
+            End Set
+        End Property
     End Class
 
     Public Class DocLinTyCImpresionAuxRowChangeEvent
@@ -17962,6 +19047,24 @@ Partial Public Class DsDocumentos
 
         Private columnNumero As Global.System.Data.DataColumn
 
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnForma_Pago As Global.System.Data.DataColumn
+
+        Private columnFPDescripcion As Global.System.Data.DataColumn
+
+        Private columnImporte As Global.System.Data.DataColumn
+
+        Private columnFecha_Pago As Global.System.Data.DataColumn
+
+        Private columnTPV_Pago As Global.System.Data.DataColumn
+
+        Private columnNombreTPV As Global.System.Data.DataColumn
+
+        Private columnPago_Aplazado As Global.System.Data.DataColumn
+
+        Private columnCobro_De_Remesa_Pago As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DocPagosImpresionAux"
@@ -17998,6 +19101,60 @@ Partial Public Class DsDocumentos
             End Get
         End Property
 
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Forma_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnForma_Pago
+            End Get
+        End Property
+
+        Public ReadOnly Property FPDescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFPDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property ImporteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImporte
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Pago
+            End Get
+        End Property
+
+        Public ReadOnly Property TPV_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTPV_Pago
+            End Get
+        End Property
+
+        Public ReadOnly Property NombreTPVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombreTPV
+            End Get
+        End Property
+
+        Public ReadOnly Property Pago_AplazadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPago_Aplazado
+            End Get
+        End Property
+
+        Public ReadOnly Property Cobro_De_Remesa_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCobro_De_Remesa_Pago
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -18031,6 +19188,14 @@ Partial Public Class DsDocumentos
             Return rowDocPagosImpresionAuxRow
         End Function
 
+        Public Overloads Function AddDocPagosImpresionAuxRow(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Forma_Pago As Decimal, ByVal FPDescripcion As String, ByVal Importe As Decimal, ByVal Fecha_Pago As Date, ByVal TPV_Pago As Decimal, ByVal NombreTPV As String, ByVal Pago_Aplazado As Boolean, ByVal Cobro_De_Remesa_Pago As Boolean) As DocPagosImpresionAuxRow
+            Dim rowDocPagosImpresionAuxRow As DocPagosImpresionAuxRow = CType(Me.NewRow,DocPagosImpresionAuxRow)
+            Dim columnValuesArray() As Object = New Object() {Serie, Numero, Linea, Forma_Pago, FPDescripcion, Importe, Fecha_Pago, TPV_Pago, NombreTPV, Pago_Aplazado, Cobro_De_Remesa_Pago}
+            rowDocPagosImpresionAuxRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDocPagosImpresionAuxRow)
+            Return rowDocPagosImpresionAuxRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DocPagosImpresionAuxDataTable = CType(MyBase.Clone,DocPagosImpresionAuxDataTable)
             cln.InitVars
@@ -18044,6 +19209,15 @@ Partial Public Class DsDocumentos
         Friend Sub InitVars()
             Me.columnSerie = MyBase.Columns("Serie")
             Me.columnNumero = MyBase.Columns("Numero")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnForma_Pago = MyBase.Columns("Forma_Pago")
+            Me.columnFPDescripcion = MyBase.Columns("FPDescripcion")
+            Me.columnImporte = MyBase.Columns("Importe")
+            Me.columnFecha_Pago = MyBase.Columns("Fecha_Pago")
+            Me.columnTPV_Pago = MyBase.Columns("TPV_Pago")
+            Me.columnNombreTPV = MyBase.Columns("NombreTPV")
+            Me.columnPago_Aplazado = MyBase.Columns("Pago_Aplazado")
+            Me.columnCobro_De_Remesa_Pago = MyBase.Columns("Cobro_De_Remesa_Pago")
         End Sub
 
         Private Sub InitClass()
@@ -18051,6 +19225,24 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnSerie)
             Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnNumero)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnForma_Pago = New Global.System.Data.DataColumn("Forma_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForma_Pago)
+            Me.columnFPDescripcion = New Global.System.Data.DataColumn("FPDescripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFPDescripcion)
+            Me.columnImporte = New Global.System.Data.DataColumn("Importe", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImporte)
+            Me.columnFecha_Pago = New Global.System.Data.DataColumn("Fecha_Pago", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Pago)
+            Me.columnTPV_Pago = New Global.System.Data.DataColumn("TPV_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTPV_Pago)
+            Me.columnNombreTPV = New Global.System.Data.DataColumn("NombreTPV", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombreTPV)
+            Me.columnPago_Aplazado = New Global.System.Data.DataColumn("Pago_Aplazado", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPago_Aplazado)
+            Me.columnCobro_De_Remesa_Pago = New Global.System.Data.DataColumn("Cobro_De_Remesa_Pago", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCobro_De_Remesa_Pago)
         End Sub
 
         Public Function NewDocPagosImpresionAuxRow() As DocPagosImpresionAuxRow
@@ -18123,6 +19315,123 @@ Partial Public Class DsDocumentos
             End Get
             Set
                 Me(Me.tableDocPagosImpresionAux.NumeroColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Forma_Pago() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.Forma_PagoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Forma_Pago' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.Forma_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Property FPDescripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.FPDescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FPDescripcion' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.FPDescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Importe() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.ImporteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Importe' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.ImporteColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha_Pago() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.Fecha_PagoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Pago' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.Fecha_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Property TPV_Pago() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.TPV_PagoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TPV_Pago' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.TPV_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Property NombreTPV() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.NombreTPVColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NombreTPV' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.NombreTPVColumn) = value
+            End Set
+        End Property
+
+        Public Property Pago_Aplazado() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.Pago_AplazadoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Pago_Aplazado' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.Pago_AplazadoColumn) = value
+            End Set
+        End Property
+
+        Public Property Cobro_De_Remesa_Pago() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocPagosImpresionAux.Cobro_De_Remesa_PagoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cobro_De_Remesa_Pago' in table 'DocPagosImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocPagosImpresionAux.Cobro_De_Remesa_PagoColumn) = value
             End Set
         End Property
     End Class
@@ -18446,6 +19755,10 @@ Partial Public Class DsDocumentos
 
         Private columnLinea As Global.System.Data.DataColumn
 
+        Private columnSublinea As Global.System.Data.DataColumn
+
+        Private columnN_Serie As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "Documentos_NSerieImpresionAux"
@@ -18488,6 +19801,18 @@ Partial Public Class DsDocumentos
             End Get
         End Property
 
+        Public ReadOnly Property SublineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSublinea
+            End Get
+        End Property
+
+        Public ReadOnly Property N_SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnN_Serie
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -18521,6 +19846,14 @@ Partial Public Class DsDocumentos
             Return rowDocumentos_NSerieImpresionAuxRow
         End Function
 
+        Public Overloads Function AddDocumentos_NSerieImpresionAuxRow(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Sublinea As Decimal, ByVal N_Serie As String) As Documentos_NSerieImpresionAuxRow
+            Dim rowDocumentos_NSerieImpresionAuxRow As Documentos_NSerieImpresionAuxRow = CType(Me.NewRow,Documentos_NSerieImpresionAuxRow)
+            Dim columnValuesArray() As Object = New Object() {Serie, Numero, Linea, Sublinea, N_Serie}
+            rowDocumentos_NSerieImpresionAuxRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDocumentos_NSerieImpresionAuxRow)
+            Return rowDocumentos_NSerieImpresionAuxRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Documentos_NSerieImpresionAuxDataTable = CType(MyBase.Clone,Documentos_NSerieImpresionAuxDataTable)
             cln.InitVars
@@ -18535,6 +19868,8 @@ Partial Public Class DsDocumentos
             Me.columnSerie = MyBase.Columns("Serie")
             Me.columnNumero = MyBase.Columns("Numero")
             Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnSublinea = MyBase.Columns("Sublinea")
+            Me.columnN_Serie = MyBase.Columns("N_Serie")
         End Sub
 
         Private Sub InitClass()
@@ -18544,6 +19879,10 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnNumero)
             Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea)
+            Me.columnSublinea = New Global.System.Data.DataColumn("Sublinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSublinea)
+            Me.columnN_Serie = New Global.System.Data.DataColumn("N_Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnN_Serie)
         End Sub
 
         Public Function NewDocumentos_NSerieImpresionAuxRow() As Documentos_NSerieImpresionAuxRow
@@ -18631,6 +19970,32 @@ Partial Public Class DsDocumentos
                 Me(Me.tableDocumentos_NSerieImpresionAux.LineaColumn) = value
             End Set
         End Property
+
+        Public Property Sublinea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_NSerieImpresionAux.SublineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sublinea' in table 'Documentos_NSerieImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_NSerieImpresionAux.SublineaColumn) = value
+            End Set
+        End Property
+
+        Public Property N_Serie() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_NSerieImpresionAux.N_SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'N_Serie' in table 'Documentos_NSerieImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_NSerieImpresionAux.N_SerieColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class Documentos_NSerieImpresionAuxRowChangeEvent
@@ -18667,6 +20032,12 @@ Partial Public Class DsDocumentos
         Private columnNumero As Global.System.Data.DataColumn
 
         Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnSublinea As Global.System.Data.DataColumn
+
+        Private columnUnidades As Global.System.Data.DataColumn
+
+        Private columnLote As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -18710,6 +20081,24 @@ Partial Public Class DsDocumentos
             End Get
         End Property
 
+        Public ReadOnly Property SublineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSublinea
+            End Get
+        End Property
+
+        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnidades
+            End Get
+        End Property
+
+        Public ReadOnly Property LoteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLote
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -18743,6 +20132,14 @@ Partial Public Class DsDocumentos
             Return rowDocumentos_LotesImpresionAuxRow
         End Function
 
+        Public Overloads Function AddDocumentos_LotesImpresionAuxRow(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Sublinea As Decimal, ByVal Unidades As Decimal, ByVal Lote As String) As Documentos_LotesImpresionAuxRow
+            Dim rowDocumentos_LotesImpresionAuxRow As Documentos_LotesImpresionAuxRow = CType(Me.NewRow,Documentos_LotesImpresionAuxRow)
+            Dim columnValuesArray() As Object = New Object() {Serie, Numero, Linea, Sublinea, Unidades, Lote}
+            rowDocumentos_LotesImpresionAuxRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDocumentos_LotesImpresionAuxRow)
+            Return rowDocumentos_LotesImpresionAuxRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As Documentos_LotesImpresionAuxDataTable = CType(MyBase.Clone,Documentos_LotesImpresionAuxDataTable)
             cln.InitVars
@@ -18757,6 +20154,9 @@ Partial Public Class DsDocumentos
             Me.columnSerie = MyBase.Columns("Serie")
             Me.columnNumero = MyBase.Columns("Numero")
             Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnSublinea = MyBase.Columns("Sublinea")
+            Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnLote = MyBase.Columns("Lote")
         End Sub
 
         Private Sub InitClass()
@@ -18766,6 +20166,12 @@ Partial Public Class DsDocumentos
             MyBase.Columns.Add(Me.columnNumero)
             Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnLinea)
+            Me.columnSublinea = New Global.System.Data.DataColumn("Sublinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSublinea)
+            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnLote = New Global.System.Data.DataColumn("Lote", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLote)
         End Sub
 
         Public Function NewDocumentos_LotesImpresionAuxRow() As Documentos_LotesImpresionAuxRow
@@ -18851,6 +20257,45 @@ Partial Public Class DsDocumentos
             End Get
             Set
                 Me(Me.tableDocumentos_LotesImpresionAux.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Sublinea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_LotesImpresionAux.SublineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Sublinea' in table 'Documentos_LotesImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_LotesImpresionAux.SublineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Unidades() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_LotesImpresionAux.UnidadesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unidades' in table 'Documentos_LotesImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_LotesImpresionAux.UnidadesColumn) = value
+            End Set
+        End Property
+
+        Public Property Lote() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_LotesImpresionAux.LoteColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Lote' in table 'Documentos_LotesImpresionAux' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_LotesImpresionAux.LoteColumn) = value
             End Set
         End Property
     End Class
