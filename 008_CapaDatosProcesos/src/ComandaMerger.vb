@@ -43,21 +43,21 @@ Partial Public Class ComandaMerger
                 Else
                     Dim claveA As ComandaLines.ClaveLineaComanda
                     claveA = New ComandaLines.ClaveLineaComanda
-                    claveA.agor = CInt(menuA.Linea_Comanda)
-                    claveA.agos = CInt(menuA.Linea)
+                    claveA.IdComanda = CInt(menuA.Linea_Comanda)
+                    claveA.IdLinea = CInt(menuA.Linea)
                     clavesA.Add(claveA)
 
                     Dim claveB As ComandaLines.ClaveLineaComanda
                     claveB = New ComandaLines.ClaveLineaComanda
-                    claveB.agor = CInt(menuA.Linea_Comanda)
-                    claveB.agos = CInt(menuA.Linea)
+                    claveB.IdComanda = CInt(menuA.Linea_Comanda)
+                    claveB.IdLinea = CInt(menuA.Linea)
                     clavesB.Add(claveB)
                 End If
             ElseIf comentariosA.Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '{1}' AND Linea_Desglose = '{2}'", menuA.Linea_Comanda, 1, menuA.Linea)).Length > 0 Then
                 Dim claveComentario As ComandaLines.ClaveLineaComanda
                 claveComentario = New ComandaLines.ClaveLineaComanda
-                claveComentario.agor = CInt(menuA.Linea_Comanda)
-                claveComentario.agos = CInt(menuA.Linea)
+                claveComentario.IdComanda = CInt(menuA.Linea_Comanda)
+                claveComentario.IdLinea = CInt(menuA.Linea)
                 clavesA.Add(claveComentario)
             End If
         Next
@@ -65,8 +65,8 @@ Partial Public Class ComandaMerger
         For Each menuB As DsComandas.Comandas_MenusRow In menusAuxB
             Dim clave As ComandaLines.ClaveLineaComanda
             clave = New ComandaLines.ClaveLineaComanda
-            clave.agor = CInt(menuB.Linea_Comanda)
-            clave.agos = CInt(menuB.Linea)
+            clave.IdComanda = CInt(menuB.Linea_Comanda)
+            clave.IdLinea = CInt(menuB.Linea)
             ' B components that have a comment are added as well, skipping keys already recorded
             ' by the first loop.
             If Not clavesB.Contains(clave) AndAlso comentariosB.Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '{1}' AND Linea_Desglose = '{2}'", menuB.Linea_Comanda, 1, menuB.Linea)).Length > 0 Then

@@ -483,7 +483,7 @@ Partial Public Class NativeInvoiceDocument
                 ReDim _ListaVtos(0)
                 Num_Vtos = 1
                 _ListaVtos(0) = New DueInstallment()
-                _ListaVtos(0).Fecha = Fecha_Base
+                _ListaVtos(0).Vencimiento = Fecha_Base
                 _ListaVtos(0).Importe = RegistroFactura.Total_A_Liquidar
 
             Else
@@ -539,43 +539,43 @@ Partial Public Class NativeInvoiceDocument
 
                 ' Periods are checked in order 1 to 4 and only the first match moves the date. A
                 ' moved date is not checked again against the other periods.
-                If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones1 AndAlso
-                    _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones1 Then
+                If _ListaVtos(zz).Vencimiento >= Oficar.Datos.Fecha_Inicio_Vacaciones1 AndAlso
+                    _ListaVtos(zz).Vencimiento <= Oficar.Datos.Fecha_Final_Vacaciones1 Then
                     ' A fixed date replaces the due date, and the day count is then added to
                     ' whichever date results. Example: 10 Aug in period 1, with a fixed date of 1
                     ' Sep and 5 days, becomes 6 Sep.
                     If Oficar.Datos.Fecha_Vto_Vacaciones1 > zSQL.FechaMinima() Then
-                        _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones1
+                        _ListaVtos(zz).Vencimiento = Oficar.Datos.Fecha_Vto_Vacaciones1
                     End If
                     If Oficar.Datos.Dias_Vto_Vacaciones1 > 0 Then
-                        _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.Datos.Dias_Vto_Vacaciones1)
+                        _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(Oficar.Datos.Dias_Vto_Vacaciones1)
                     End If
                 Else
-                    If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones2 AndAlso
-                        _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones2 Then
+                    If _ListaVtos(zz).Vencimiento >= Oficar.Datos.Fecha_Inicio_Vacaciones2 AndAlso
+                        _ListaVtos(zz).Vencimiento <= Oficar.Datos.Fecha_Final_Vacaciones2 Then
                         If Oficar.Datos.Fecha_Vto_Vacaciones2 > zSQL.FechaMinima() Then
-                            _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones2
+                            _ListaVtos(zz).Vencimiento = Oficar.Datos.Fecha_Vto_Vacaciones2
                         End If
                         If Oficar.Datos.Dias_Vto_Vacaciones2 > 0 Then
-                            _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.Datos.Dias_Vto_Vacaciones2)
+                            _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(Oficar.Datos.Dias_Vto_Vacaciones2)
                         End If
                     Else
-                        If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones3 AndAlso
-                            _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones3 Then
+                        If _ListaVtos(zz).Vencimiento >= Oficar.Datos.Fecha_Inicio_Vacaciones3 AndAlso
+                            _ListaVtos(zz).Vencimiento <= Oficar.Datos.Fecha_Final_Vacaciones3 Then
                             If Oficar.Datos.Fecha_Vto_Vacaciones3 > zSQL.FechaMinima() Then
-                                _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones3
+                                _ListaVtos(zz).Vencimiento = Oficar.Datos.Fecha_Vto_Vacaciones3
                             End If
                             If Oficar.Datos.Dias_Vto_Vacaciones3 > 0 Then
-                                _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.Datos.Dias_Vto_Vacaciones3)
+                                _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(Oficar.Datos.Dias_Vto_Vacaciones3)
                             End If
                         Else
-                            If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones4 AndAlso
-                                _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones4 Then
+                            If _ListaVtos(zz).Vencimiento >= Oficar.Datos.Fecha_Inicio_Vacaciones4 AndAlso
+                                _ListaVtos(zz).Vencimiento <= Oficar.Datos.Fecha_Final_Vacaciones4 Then
                                 If Oficar.Datos.Fecha_Vto_Vacaciones4 > zSQL.FechaMinima() Then
-                                    _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones4
+                                    _ListaVtos(zz).Vencimiento = Oficar.Datos.Fecha_Vto_Vacaciones4
                                 End If
                                 If Oficar.Datos.Dias_Vto_Vacaciones4 > 0 Then
-                                    _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.Datos.Dias_Vto_Vacaciones4)
+                                    _ListaVtos(zz).Vencimiento = _ListaVtos(zz).Vencimiento.AddDays(Oficar.Datos.Dias_Vto_Vacaciones4)
                                 End If
                             End If
                         End If
@@ -596,7 +596,7 @@ Partial Public Class NativeInvoiceDocument
                 ' Lines are numbered from 1.
                 lf.Linea = zz + 1
                 lf.Importe = _ListaVtos(zz).Importe
-                lf.Fecha = _ListaVtos(zz).Fecha
+                lf.Vencimiento = _ListaVtos(zz).Vencimiento
 
                 ' Collection fields start empty, and FechaMinima marks the installment as not yet
                 ' paid.

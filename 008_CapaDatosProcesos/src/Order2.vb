@@ -2326,8 +2326,8 @@ Partial Public Class Order2
          Cabecera.CIF_Cliente = documento.PaymentMethod
          Cabecera.TipoDocumento_Cliente = documento.DiscountRate
          Cabecera.PaisResidencia_Cliente = documento.PaymentTermDays
-         Cabecera.SubCliente = documento.NetAmount
-         Cabecera.Nombre_SubCliente = documento.NetCode
+         Cabecera.SubCliente = documento.AdjustedAmount
+         Cabecera.Nombre_SubCliente = documento.AdjustmentReason
 
          msb(documento.ManualAmount)
 
@@ -2354,7 +2354,7 @@ Partial Public Class Order2
          Else
             ' bfqr picks the pricing source for every line. A value outside these four cases
             ' leaves prices as they are, and only moi runs.
-            Select Case documento.bfqr
+            Select Case documento.FlowKind
                Case CustomerMaintenance.OrderFlowKind.Tarifa
                   For Each linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
                      RecalcularPrecioLinea(linea, PriceTier.Cliente, calcTarifa, tasas, tarifa)

@@ -534,7 +534,7 @@ Partial Public Class OrderEntry
                 MessageBoxError(String.Format(Traducs.Traducs.Traduc(9115), 6), False, False)
                 Return
             End If
-            If CurrentOrder.mhb.ComandaFacturada_Weblink Then
+            If CurrentOrder.Cabecera.ComandaFacturada_Weblink Then
                 MessageBoxError(Traducs.Traducs.Traduc(23155), False, False)
                 Return
             End If
@@ -699,10 +699,10 @@ Partial Public Class OrderEntry
                             ' NewRow only creates a detached row. It is handed to CurrentOrder.mja
                             ' together with the table and the parent line.
                             Dim supplement As CapaDatos.DsComandas.Comandas_SuplementosRow = CType(_supplementTable.NewRow(), CapaDatos.DsComandas.Comandas_SuplementosRow)
-                            supplement.Tipo = CurrentOrder.mhb.Tipo
-                            supplement.Salon_Barra = CurrentOrder.mhb.Salon_Barra
-                            supplement.Numero_Referencia = CurrentOrder.mhb.Numero_Referencia
-                            supplement.Terminal = CurrentOrder.mhb.Terminal
+                            supplement.Tipo = CurrentOrder.Cabecera.Tipo
+                            supplement.Salon_Barra = CurrentOrder.Cabecera.Salon_Barra
+                            supplement.Numero_Referencia = CurrentOrder.Cabecera.Numero_Referencia
+                            supplement.Terminal = CurrentOrder.Cabecera.Terminal
                             supplement.Linea_Comandas = _currentLine.Linea
                             supplement.Tipo_Desglose = 0D
                             supplement.Linea_Desglose = 0D

@@ -101,18 +101,18 @@ Partial Public Class OrderEntry
         Dim DsMotivoVentaNoAdmitida As String = ""
 
         ' Orders invoiced through Weblink are refused before either path.
-        If CurrentOrder.mhb.ComandaFacturada_Weblink Then
+        If CurrentOrder.Cabecera.ComandaFacturada_Weblink Then
             MessageBoxError(Traduc(23155), False, False)
             Exit Sub
         End If
 
         ' The first failing whole-order check shows its message and stops.
         If edTodasLasLineas Then
-            If CurrentOrder.mhb.Regalo Then
+            If CurrentOrder.Cabecera.Regalo Then
                 MessageBoxError(Traduc(9250), False, False)
                 Exit Sub
             End If
-            If _configuration.HasJalterix AndAlso CurrentOrder.mhb.Codigo_Cliente_Jalterix > 0 Then
+            If _configuration.HasJalterix AndAlso CurrentOrder.Cabecera.Codigo_Cliente_Jalterix > 0 Then
                 MessageBoxError(Traduc(14157), False, False)
                 Exit Sub
             End If
@@ -120,7 +120,7 @@ Partial Public Class OrderEntry
                 MessageBoxError(Traduc(14156), False, False)
                 Exit Sub
             End If
-            If CurrentOrder.mhb.Personal Then
+            If CurrentOrder.Cabecera.Personal Then
                 MessageBoxError(Traduc(9251), False, False)
                 Exit Sub
             End If
@@ -200,7 +200,7 @@ Partial Public Class OrderEntry
 
         oxe(salonDestino, mesaDestino)
         ' A move onto the same salon and table is skipped.
-        If CurrentOrder.mhb.Salon_Barra = salonDestino AndAlso CurrentOrder.mhb.Numero_Referencia = mesaDestino Then Exit Sub
+        If CurrentOrder.Cabecera.Salon_Barra = salonDestino AndAlso CurrentOrder.Cabecera.Numero_Referencia = mesaDestino Then Exit Sub
         If Not oxc(New Decimal(mesaDestino), New Decimal(salonDestino)) Then Exit Sub
 
         ' When absc() holds on a handheld, only tables 1 to 3 are accepted.
@@ -369,7 +369,7 @@ Partial Public Class OrderEntry
                             slTipoIVA = _configuration.ria(Lin2.PLU, nrb())
                         End If
 
-                        TpvAlQueTranferir.TraspasoRecibirLinea(CurrentOrder, Lin2, CurrentOrder.mhb.IVA_Incluido, slPrecioBasico, slTipoIVA, Lin, LineasBarra, -1D, LineaWeblinkDestino)
+                        TpvAlQueTranferir.TraspasoRecibirLinea(CurrentOrder, Lin2, CurrentOrder.Cabecera.IVA_Incluido, slPrecioBasico, slTipoIVA, Lin, LineasBarra, -1D, LineaWeblinkDestino)
 
 
                         ' The last entry of LineasBarra is taken as the destination line of the
@@ -432,7 +432,7 @@ Partial Public Class OrderEntry
                     Recargo_De_Pct = Recargo > 0
                 End If
                 If bdSePuedePasarEl_Recargo_De_Propina AndAlso Recargo = 0 Then
-                    Recargo = CurrentOrder.mhb.Recargo_Total
+                    Recargo = CurrentOrder.Cabecera.Recargo_Total
                     Recargo_De_Pct = False
                 End If
 
@@ -445,12 +445,12 @@ Partial Public Class OrderEntry
                 ' when it is zero. Otherwise a destination percentage wins. Two fixed amounts
                 ' above zero add up, so 3 + 2 = 5. A destination with neither keeps Dto at 0.
                 If bdSePuedePasarEl_Recargo_De_Propina Then
-                    If CurrentOrder.mhb.Dto_De_Pct Then
-                        Dto_De_Pct = CurrentOrder.mhb.Dto_De_Pct
-                        Dto = CurrentOrder.mhb.Dto_Pct
+                    If CurrentOrder.Cabecera.Dto_De_Pct Then
+                        Dto_De_Pct = CurrentOrder.Cabecera.Dto_De_Pct
+                        Dto = CurrentOrder.Cabecera.Dto_Pct
                     Else
-                        Dto_De_Pct = CurrentOrder.mhb.Dto_De_Pct
-                        Dto = CurrentOrder.mhb.Dto_Total
+                        Dto_De_Pct = CurrentOrder.Cabecera.Dto_De_Pct
+                        Dto = CurrentOrder.Cabecera.Dto_Total
                     End If
                 Else
                     If TpvAlQueTranferir.Cabecera.Dto_De_Pct Then
@@ -458,7 +458,7 @@ Partial Public Class OrderEntry
                         Dto = TpvAlQueTranferir.Cabecera.Dto_Pct
                     Else
                         If TpvAlQueTranferir.Cabecera.Dto_Total > 0 Then
-                            If Not CurrentOrder.mhb.Dto_De_Pct AndAlso CurrentOrder.mhb.Dto_Total > 0 Then
+                            If Not CurrentOrder.Cabecera.Dto_De_Pct AndAlso CurrentOrder.Cabecera.Dto_Total > 0 Then
                                 Dto_De_Pct = TpvAlQueTranferir.Cabecera.Dto_De_Pct
                                 Dto = CurrentOrder.Cabecera.Dto_Total + TpvAlQueTranferir.Cabecera.Dto_Total
                             Else
@@ -495,9 +495,9 @@ Partial Public Class OrderEntry
                     ' With split VAT types, each line keeps its own Submesa instead of all going
                     ' to Lin.
                     If AnyadirTiposDeIva_Desdoblados Then
-                        TpvAlQueTranferir.TraspasoRecibirLinea(CurrentOrder, Lin2, CurrentOrder.mhb.IVA_Incluido, slPrecioBasico, slTipoIVA, Lin2.Submesa, LineasBarra, -1D, 0)
+                        TpvAlQueTranferir.TraspasoRecibirLinea(CurrentOrder, Lin2, CurrentOrder.Cabecera.IVA_Incluido, slPrecioBasico, slTipoIVA, Lin2.Submesa, LineasBarra, -1D, 0)
                     Else
-                        TpvAlQueTranferir.TraspasoRecibirLinea(CurrentOrder, Lin2, CurrentOrder.mhb.IVA_Incluido, slPrecioBasico, slTipoIVA, Lin, LineasBarra, -1D, 0)
+                        TpvAlQueTranferir.TraspasoRecibirLinea(CurrentOrder, Lin2, CurrentOrder.Cabecera.IVA_Incluido, slPrecioBasico, slTipoIVA, Lin, LineasBarra, -1D, 0)
                     End If
 
 
@@ -523,12 +523,12 @@ Partial Public Class OrderEntry
 
                 If bdPedirValidacion Then
 
-                    TpvAlQueTranferir.mrw(CurrentOrder.mhb.Codigo_Cliente, CurrentOrder.mhb.Nombre_Cliente, CurrentOrder.mhb.Nombre_Fiscal_Largo, CurrentOrder.mhb.SubCliente, CurrentOrder.mhb.Nombre_SubCliente, CurrentOrder.mhb.Direccion_Entrega,
-                                          CurrentOrder.mhb.CP_Cliente, CurrentOrder.mhb.Poblacion_Cliente, CurrentOrder.mhb.Provincia_Cliente, CurrentOrder.mhb.Pais_Cliente, CurrentOrder.mhb.Tel_Fijo_Cliente, CurrentOrder.mhb.Tel_Movil_Cliente,
-                                          CurrentOrder.mhb.Email_Cliente, CurrentOrder.mhb.CIF_Cliente, CurrentOrder.mhb.TipoDocumento_Cliente, CurrentOrder.mhb.PaisResidencia_Cliente, EbeInternoAsociado, CurrentOrder.mhb.Codigo_Cliente_Pago)
+                    TpvAlQueTranferir.mrw(CurrentOrder.Cabecera.Codigo_Cliente, CurrentOrder.Cabecera.Nombre_Cliente, CurrentOrder.Cabecera.Nombre_Fiscal_Largo, CurrentOrder.Cabecera.SubCliente, CurrentOrder.Cabecera.Nombre_SubCliente, CurrentOrder.Cabecera.Direccion_Entrega,
+                                          CurrentOrder.Cabecera.CP_Cliente, CurrentOrder.Cabecera.Poblacion_Cliente, CurrentOrder.Cabecera.Provincia_Cliente, CurrentOrder.Cabecera.Pais_Cliente, CurrentOrder.Cabecera.Tel_Fijo_Cliente, CurrentOrder.Cabecera.Tel_Movil_Cliente,
+                                          CurrentOrder.Cabecera.Email_Cliente, CurrentOrder.Cabecera.CIF_Cliente, CurrentOrder.Cabecera.TipoDocumento_Cliente, CurrentOrder.Cabecera.PaisResidencia_Cliente, EbeInternoAsociado, CurrentOrder.Cabecera.Codigo_Cliente_Pago)
 
                 End If
-                If bdPasarAlCliente_Market Then TpvAlQueTranferir.mrz(CurrentOrder.mhb)
+                If bdPasarAlCliente_Market Then TpvAlQueTranferir.mrz(CurrentOrder.Cabecera)
 
                 ' Each of these keeps the destination value when it is above zero; otherwise the
                 ' source value is used.

@@ -67,19 +67,19 @@ Partial Public Class OrderEntry
                             ' monitorKey stays empty and terminal stays 0 unless the monitor check
                             ' passes. They are used only under the same check after the loop.
                             Dim monitorKey As String = ""
-                            commandType = CurrentOrder.mhb.Tipo
+                            commandType = CurrentOrder.Cabecera.Tipo
                             If Monitor.__n2ef149c55017fc182f679350() Then
                                 monitorKey = CurrentOrder.mrd.ToString
-                                terminal = CInt(CurrentOrder.mhb.Terminal)
+                                terminal = CInt(CurrentOrder.Cabecera.Terminal)
                             End If
                             ' These are read before the loop, so later steps use the order's
                             ' values as they were when billing started, even after CurrentOrder is
                             ' cleared or restored inside the loop.
-                            salon = CurrentOrder.mhb.Salon_Barra
-                            reference = CurrentOrder.mhb.Numero_Referencia
-                            kitchenNumber = CInt(CurrentOrder.mhb.Num_Comanda_Cocina)
-                            Dim weblink As Integer = CurrentOrder.mhb.Weblink
-                            Dim weblinkId As String = CurrentOrder.mhb.IdWeblink
+                            salon = CurrentOrder.Cabecera.Salon_Barra
+                            reference = CurrentOrder.Cabecera.Numero_Referencia
+                            kitchenNumber = CInt(CurrentOrder.Cabecera.Num_Comanda_Cocina)
+                            Dim weblink As Integer = CurrentOrder.Cabecera.Weblink
+                            Dim weblinkId As String = CurrentOrder.Cabecera.IdWeblink
                             documentType = 0
                             invoiced = False
                             movedLines = False
@@ -105,7 +105,7 @@ Partial Public Class OrderEntry
                                 If bolPuedeRealizarAccion Then
                                     Dim totalHandler As zh = _totalChangedHandler
                                     If totalHandler IsNot Nothing Then
-                                        totalHandler.Invoke(zDecimales.FPrecioParaTotal(CurrentOrder.mhb.Total_Con_Propina), PrepaidAmount)
+                                        totalHandler.Invoke(zDecimales.FPrecioParaTotal(CurrentOrder.Cabecera.Total_Con_Propina), PrepaidAmount)
                                     End If
                                     finished = True
                                 Else
@@ -137,7 +137,7 @@ Partial Public Class OrderEntry
                                                 ' that case the order is not released or cleared
                                                 ' here.
                                                 If moveLines = False OrElse AppState.GeneralParams.EnSeparacionDeMesas_Tpv <> 1 Then
-                                                    amz.rbx(CurrentOrder.mhb.Salon_Barra, CurrentOrder.mhb.Numero_Referencia, True)
+                                                    amz.rbx(CurrentOrder.Cabecera.Salon_Barra, CurrentOrder.Cabecera.Numero_Referencia, True)
                                                     CurrentOrder.mqr()
                                                     nvp(False, False)
                                                 End If
@@ -271,16 +271,16 @@ Partial Public Class OrderEntry
                     Dim terminal As Integer
                     Dim commandType As TiposComanda
                     Dim salon As Decimal
-                    commandType = CurrentOrder.mhb.Tipo
+                    commandType = CurrentOrder.Cabecera.Tipo
                     ' salon is set only here. It is read only under the same monitor check.
                     If Monitor.__n2ef149c55017fc182f679350() Then
                         monitorKey = CurrentOrder.mrd.ToString
-                        terminal = CInt(CurrentOrder.mhb.Terminal)
-                        salon = CurrentOrder.mhb.Salon_Barra
+                        terminal = CInt(CurrentOrder.Cabecera.Terminal)
+                        salon = CurrentOrder.Cabecera.Salon_Barra
                     End If
-                    Dim kitchenNumber As Integer = CInt(CurrentOrder.mhb.Num_Comanda_Cocina)
-                    Dim weblink As Integer = CurrentOrder.mhb.Weblink
-                    Dim weblinkId As String = CurrentOrder.mhb.IdWeblink
+                    Dim kitchenNumber As Integer = CInt(CurrentOrder.Cabecera.Num_Comanda_Cocina)
+                    Dim weblink As Integer = CurrentOrder.Cabecera.Weblink
+                    Dim weblinkId As String = CurrentOrder.Cabecera.IdWeblink
                     ' This starts as True, so if no split handler is attached, nothing is changed.
                     Dim cancelled As Boolean = True
                     Dim doInvoice As Boolean
@@ -318,11 +318,11 @@ Partial Public Class OrderEntry
                                         If sales(index) IsNot Nothing AndAlso sales(index).IsEnabled Then
                                             ' If an earlier ticket already carries an enabled sale
                                             ' with the same BaseAmount, this ticket gets the one
-                                            ' from LoyaltyAccountFactory.xwn. If that result is
+                                            ' from LoyaltyAccountFactory.LoadDocument. If that result is
                                             ' not enabled, sales(index) is used.
                                             For previous = 0 To index - 1
                                                 If sales(previous) IsNot Nothing AndAlso sales(previous).IsEnabled AndAlso sales(previous).IsEnabled AndAlso sales(index).IsEnabled AndAlso (sales(previous).BaseAmount = sales(index).BaseAmount) Then
-                                                    sale = LoyaltyAccountFactory.xwn(sales(index).BaseAmount)
+                                                    sale = LoyaltyAccountFactory.LoadDocument(sales(index).BaseAmount)
                                                     Exit For
                                                 End If
                                             Next

@@ -269,11 +269,11 @@ Partial Public Class OrderEntry
 
             ' Every row added below takes these four header keys from CurrentOrder.mhb, so it
             ' belongs to the same order.
-            Linea.Tipo = Me.CurrentOrder.mhb.Tipo
-            Linea.Tipo = Me.CurrentOrder.mhb.Tipo
-            Linea.Salon_Barra = Me.CurrentOrder.mhb.Salon_Barra
-            Linea.Numero_Referencia = Me.CurrentOrder.mhb.Numero_Referencia
-            Linea.Terminal = Me.CurrentOrder.mhb.Terminal
+            Linea.Tipo = Me.CurrentOrder.Cabecera.Tipo
+            Linea.Tipo = Me.CurrentOrder.Cabecera.Tipo
+            Linea.Salon_Barra = Me.CurrentOrder.Cabecera.Salon_Barra
+            Linea.Numero_Referencia = Me.CurrentOrder.Cabecera.Numero_Referencia
+            Linea.Terminal = Me.CurrentOrder.Cabecera.Terminal
             ' Gift is always cleared on the order line, even when the document line was a gift.
             Linea.Regalo = False
 
@@ -299,10 +299,10 @@ Partial Public Class OrderEntry
                 ' order.
                 For Each Fastfood_Linea_Doc In TodasLas_LineasDoc.Lin(3).Select("Linea_Documentos = " & LineaDocumento.Linea, "Mitad ASC, Linea ASC")
                     Linea_Fastfood_Dto = Me.CurrentOrder.Lin(5).NewRow
-                    Linea_Fastfood_Dto.Tipo = Me.CurrentOrder.mhb.Tipo
-                    Linea_Fastfood_Dto.Salon_Barra = Me.CurrentOrder.mhb.Salon_Barra
-                    Linea_Fastfood_Dto.Numero_Referencia = Me.CurrentOrder.mhb.Numero_Referencia
-                    Linea_Fastfood_Dto.Terminal = Me.CurrentOrder.mhb.Terminal
+                    Linea_Fastfood_Dto.Tipo = Me.CurrentOrder.Cabecera.Tipo
+                    Linea_Fastfood_Dto.Salon_Barra = Me.CurrentOrder.Cabecera.Salon_Barra
+                    Linea_Fastfood_Dto.Numero_Referencia = Me.CurrentOrder.Cabecera.Numero_Referencia
+                    Linea_Fastfood_Dto.Terminal = Me.CurrentOrder.Cabecera.Terminal
                     Linea_Fastfood_Dto.Linea_Comanda = Linea.Linea
                     ' The maximum is read again on every pass after the previous Add, so the
                     ' numbers follow on: with a current maximum of 4, three rows get 5, 6 and 7.
@@ -353,10 +353,10 @@ Partial Public Class OrderEntry
                 ' order.
                 For Each Pack_Linea_Doc In TodasLas_LineasDoc.Lin(7).Select("Linea_Documentos = " & LineaDocumento.Linea, "Grupo ASC, Linea ASC")
                     Linea_Pack_Dto = Me.CurrentOrder.Lin(8).NewRow
-                    Linea_Pack_Dto.Tipo = Me.CurrentOrder.mhb.Tipo
-                    Linea_Pack_Dto.Salon_Barra = Me.CurrentOrder.mhb.Salon_Barra
-                    Linea_Pack_Dto.Numero_Referencia = Me.CurrentOrder.mhb.Numero_Referencia
-                    Linea_Pack_Dto.Terminal = Me.CurrentOrder.mhb.Terminal
+                    Linea_Pack_Dto.Tipo = Me.CurrentOrder.Cabecera.Tipo
+                    Linea_Pack_Dto.Salon_Barra = Me.CurrentOrder.Cabecera.Salon_Barra
+                    Linea_Pack_Dto.Numero_Referencia = Me.CurrentOrder.Cabecera.Numero_Referencia
+                    Linea_Pack_Dto.Terminal = Me.CurrentOrder.Cabecera.Terminal
                     Linea_Pack_Dto.Linea_Comanda = Linea.Linea
                     Linea_Pack_Dto.Linea = Me.CurrentOrder.Lineas_MaximoValorEntero(8, "Linea") + 1
                     Linea_Pack_Dto.Grupo = Pack_Linea_Doc.Grupo

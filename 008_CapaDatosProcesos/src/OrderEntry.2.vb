@@ -946,7 +946,7 @@ Partial Public Class OrderEntry
                     If pSolicitudCliente IsNot Nothing Then
                         pSolicitudCliente.Invoke(False, pDatosClientePaso)
                     End If
-                    pMensajesAuxiliaresCruzado = LoyaltyAccountFactory.Crear(pDatosClientePaso)
+                    pMensajesAuxiliaresCruzado = LoyaltyAccountFactory.CreateCustomerDocument(pDatosClientePaso)
                 Case ModTiposTpv.TiposDocumento.FacturaAutomatica
                     pDatosClientePaso.Nombre = DatosVenta.ClienteDefecto.Nombre
                     pDatosClientePaso.NombreFiscalLargo = DatosVenta.ClienteDefecto.NombreFiscalLargo
@@ -957,7 +957,7 @@ Partial Public Class OrderEntry
                     pDatosClientePaso.TipoDocumento = DatosVenta.ClienteDefecto.TipoDocumento
                     pDatosClientePaso.PaisResidencia = DatosVenta.ClienteDefecto.PaisResidencia
                     pDatosClientePaso.NombreFiscalLargo = DatosVenta.ClienteDefecto.NombreFiscalLargo
-                    pMensajesAuxiliaresCruzado = LoyaltyAccountFactory.Crear(pDatosClientePaso)
+                    pMensajesAuxiliaresCruzado = LoyaltyAccountFactory.CreateCustomerDocument(pDatosClientePaso)
             End Select
         End If
 

@@ -524,7 +524,7 @@ Partial Public Class OrderEntry
         If documento.Cabecera.Codigo_Cliente <= 0 Then
             cuentaPuntos = New AnonymousLoyaltyAccount()
         ElseIf Not documento.Cabecera.Servicio_Domicilio Then
-            cuentaPuntos = LoyaltyAccountFactory.xwn(documento.Cabecera.Codigo_Cliente)
+            cuentaPuntos = LoyaltyAccountFactory.LoadDocument(documento.Cabecera.Codigo_Cliente)
         Else
             cuentaPuntos = LoyaltyAccountFactory.xwo(documento.Cabecera.Codigo_Cliente)
         End If
@@ -583,13 +583,13 @@ Partial Public Class OrderEntry
             Dim diferenciaPuntos As Decimal = puntosAnteriores - documento.Cabecera.Total_Puntos_Regalo
             If diferenciaPuntos <> 0 Then
                 Dim errPuntos As String = ""
-                If Not cuentaPuntos.__nea6f85dce4c5411b8b16e510(diferenciaPuntos, _sessionDate, documento.Cabecera.Terminal, errPuntos) Then
+                If Not cuentaPuntos.AcumularPuntos(diferenciaPuntos, _sessionDate, documento.Cabecera.Terminal, errPuntos) Then
                     MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
                 End If
             End If
         End If
 
-        documento.Cabecera.Puntos_Acumulados = cuentaPuntos.__n468cfd579bb11aeaba5d5100(String.Empty)
+        documento.Cabecera.Puntos_Acumulados = cuentaPuntos.ObtenerPuntos(String.Empty)
         documento.Cabecera.Saldo_Tarjeta = 0
 
         Dim vales As New List(Of VoucherPayment)

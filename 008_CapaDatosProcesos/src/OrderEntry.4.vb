@@ -253,7 +253,7 @@ Partial Public Class OrderEntry
         ConsumptionControl = New SerialNumberRegistry()
         PerchaWriter = New CloakroomSettings()
         ScaleLock = New Perifericos.HAL_Balanza()
-        bcho = New InactivityMonitor()
+        InactivityWatcher = New InactivityMonitor()
         CurrentSession2 = New LoyaltyCardService()
 
         ' Shared values are filled only when unset, so the first instance fixes terminal, date and
@@ -433,8 +433,8 @@ Partial Public Class OrderEntry
                 ' time and a non-blank lock password.
                 nSegundosBloqueo = _configuration.TerminalSettings.Tiempo_Bloqueo_Automatico.Minute * 60 + _configuration.TerminalSettings.Tiempo_Bloqueo_Automatico.Second
                 If nSegundosBloqueo > 0 AndAlso _configuration.TerminalSettings.Password_Bloqueo.Trim() <> "" Then
-                    bcho.bcxk = nSegundosBloqueo
-                    bcho.bcxj = True
+                    InactivityWatcher.bcxk = nSegundosBloqueo
+                    InactivityWatcher.bcxj = True
                 End If
                 If _configuration.TerminalSettings.Activar_Fondo_Espera Then
                     ' AndAlso binds tighter than OrElse, so this reads as mode 1, or mode 3, or
@@ -442,17 +442,17 @@ Partial Public Class OrderEntry
                     If _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 1 OrElse _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 3 OrElse _configuration.TerminalSettings.Fondo_Espera_Salon_Imagen = 2 AndAlso My.Computer.FileSystem.FileExists(zClsGraf.RutaGrafico_Desrelativiza(_configuration.TerminalSettings.Fondo_Espera_Ruta_Imagen)) Then
                         ' Uses the same minutes-and-seconds rule as the lock time.
                         nSegundosEspera = _configuration.TerminalSettings.Fondo_Espera_Tiempo_Activacion.Minute * 60 + _configuration.TerminalSettings.Fondo_Espera_Tiempo_Activacion.Second
-                        bcho.bcxh = nSegundosEspera
-                        bcho.bcxg = True
+                        InactivityWatcher.bcxh = nSegundosEspera
+                        InactivityWatcher.bcxg = True
                     End If
                 End If
             End If
 
             nTiempo = TicketPrinter.blci()
-            ' A positive value from blci sets bcxn and turns IsEnabled off on bcho.
+            ' A positive value from blci sets bcxn and turns IsEnabled off on InactivityWatcher.
             If nTiempo > 0 Then
-                bcho.bcxn = nTiempo
-                bcho.IsEnabled = False
+                InactivityWatcher.bcxn = nTiempo
+                InactivityWatcher.IsEnabled = False
             End If
 
             nah = New amf()
@@ -568,7 +568,7 @@ Partial Public Class OrderEntry
             ' CandidatoInicioPedido: selection disabled, customer order, and the
             ' customer-or-supplier comparison. Otherwise an uncalculated candidate would be handed
             ' back.
-            If Not ArticleSelection.IsEnabled OrElse ArticleSelection.bfqr = CustomerMaintenance.OrderFlowKind.EditandoPedidoCliente OrElse ArticleSelection.bfqr = CustomerMaintenance.OrderFlowKind.EditandoPedidoClienteOProveedor Then
+            If Not ArticleSelection.IsEnabled OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoCliente OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoClienteOProveedor Then
                 CandidatoInicioPedido.TerminalParametersRow = _configuration.TerminalSettings
                 CandidatoInicioPedido.ValidFrom = _sessionDate
                 CandidatoInicioPedido.ValidTo = Date.Now
@@ -632,7 +632,7 @@ Partial Public Class OrderEntry
         ' The same pairing applies here. This candidate is calculated whenever the selection below
         ' can return CandidatoInicio2: abnz on, abnm off, free shop, and the cheapest-price
         ' comparison.
-        If AppConfiguration.abnz() OrElse Not AppConfiguration.abnm() OrElse ArticleSelection.bfqr = CustomerMaintenance.OrderFlowKind.GestionarComoTiendaLibre OrElse ArticleSelection.bfqr = CustomerMaintenance.OrderFlowKind.EditandoPedidoClienteOProveedor Then
+        If AppConfiguration.abnz() OrElse Not AppConfiguration.abnm() OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.GestionarComoTiendaLibre OrElse ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoClienteOProveedor Then
 
             CandidatoInicio2.TerminalParametersRow = _configuration.TerminalSettings
             CandidatoInicio2.ValidFrom = _sessionDate
@@ -700,7 +700,7 @@ Partial Public Class OrderEntry
         ' Built only for the supplier-order and customer-or-supplier flows, the only ones that can
         ' return it through CandidatoFinal.
         If AppConfiguration.abnm() Then
-            If Me.ArticleSelection.bfqr = CustomerMaintenance.OrderFlowKind.EditandoPedidoProveedor OrElse Me.ArticleSelection.bfqr = CustomerMaintenance.OrderFlowKind.EditandoPedidoClienteOProveedor Then
+            If Me.ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoProveedor OrElse Me.ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoClienteOProveedor Then
                 CandidatoSincroFin._orderType = Me._orderType
                 CandidatoSincroFin._terminalParams = _configuration.TerminalSettings
                 CandidatoSincroFin._isManual = _configuration.rnv(obu())
@@ -731,7 +731,7 @@ Partial Public Class OrderEntry
                 ' A bfqr value outside these four cases leaves CandidatoInicio and CandidatoFinal
                 ' as the caller passed them. In every matched case exactly one of the two is set
                 ' and the other is Nothing.
-                Select Case Me.ArticleSelection.bfqr
+                Select Case Me.ArticleSelection.FlowKind
                     Case CustomerMaintenance.OrderFlowKind.GestionarComoTiendaLibre
                         CandidatoInicio = CandidatoInicio2
                         CandidatoFinal = Nothing

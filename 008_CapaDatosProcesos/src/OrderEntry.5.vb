@@ -38,7 +38,7 @@ Partial Public Class OrderEntry
 		End If
 
 
-		If CurrentOrder.mhb.ComandaFacturada_Weblink Then
+		If CurrentOrder.Cabecera.ComandaFacturada_Weblink Then
 			MessageBoxError(Traducs.Traducs.Traduc(23155), False, False)
 			Return
 		End If
@@ -230,7 +230,7 @@ Partial Public Class OrderEntry
 			' tariffRow and agreedPriceRow are only looked up when ArticleSelection.IsEnabled is
 			' true. Otherwise, in these flows, only a manual price or IsRetail lets the line
 			' through.
-			If Me.ArticleSelection.bfqr = CustomerMaintenance.OrderFlowKind.Industrial OrElse Me.ArticleSelection.bfqr = CustomerMaintenance.OrderFlowKind.Tienda Then
+			If Me.ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.Industrial OrElse Me.ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.Tienda Then
 				If (tariffRow Is Nothing) AndAlso (agreedPriceRow Is Nothing) AndAlso (Not manualPrice) AndAlso (Not Me.IsRetail) Then
 
 					MessageBoxError(Traducs.Traducs.Traduc(9137), False, False)

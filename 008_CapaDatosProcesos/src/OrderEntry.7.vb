@@ -103,7 +103,7 @@ Partial Public Class OrderEntry
 
             Dim Documento As SalesDocumentBase
             If aCodigo = -1 Then
-                Documento = LoyaltyAccountFactory.LoadDocument(CurrentOrder.Header)
+                Documento = LoyaltyAccountFactory.LoadDocument(CurrentOrder.Cabecera)
             Else
                 Documento = LoyaltyAccountFactory.LoadDocument(aCodigo)
             End If
@@ -239,10 +239,10 @@ Partial Public Class OrderEntry
                                 If ChangeOrderType(ModTiposTpv.TiposComanda.Barra) Then
                                     ' The header key is read before ResetCustomer, ClearOrder and
                                     ' the re-keying, which replace it.
-                                    Dim tip As CapaUtil.ModTiposTpv.TiposComanda = CurrentOrder.Header.Tipo
-                                    Dim sb As Decimal = CurrentOrder.Header.Salon_Barra
-                                    Dim m As Decimal = CurrentOrder.Header.Mesa
-                                    Dim t As Decimal = CurrentOrder.Header.Terminal
+                                    Dim tip As CapaUtil.ModTiposTpv.TiposComanda = CurrentOrder.Cabecera.Tipo
+                                    Dim sb As Decimal = CurrentOrder.Cabecera.Salon_Barra
+                                    Dim m As Decimal = CurrentOrder.Cabecera.Mesa
+                                    Dim t As Decimal = CurrentOrder.Cabecera.Terminal
                                     'HAy que cambiar mesa a barra, solo se hace cuando se pasa la mesa, la barra ya se pidio antes
                                     '   debemos dejar lña comanda en blanco, sin cliente ni nada, para que parezca la comanda que se pasado a barra
                                     ResetCustomer(0)
@@ -250,7 +250,7 @@ Partial Public Class OrderEntry
 
                                     ' The order is re-keyed as bar with room and table 0 on the
                                     ' same terminal.
-                                    CurrentOrder.CambiarClavePrincipal_ConSincroniaVisual(ModTiposTpv.TiposComanda.Barra, 0D, 0D, CurrentOrder.Header.Terminal)
+                                    CurrentOrder.CambiarClavePrincipal_ConSincroniaVisual(ModTiposTpv.TiposComanda.Barra, 0D, 0D, CurrentOrder.Cabecera.Terminal)
 
 
                                     ' Only a table origin is registered. A pickup order moved to
@@ -307,10 +307,10 @@ Partial Public Class OrderEntry
                     ' only at the end, after ApplyDocument.
                     If CurrentOrder.HasCashPending Then
                         Dim Mensaje As String = ""
-                        If CurrentOrder.Header.Codigo_Cliente = 0 Then
+                        If CurrentOrder.Cabecera.Codigo_Cliente = 0 Then
                             Mensaje = Traduc(9230)
                         Else
-                            Mensaje = String.Format(Traduc(9231), CurrentOrder.Header.Nombre_Cliente.Trim)
+                            Mensaje = String.Format(Traduc(9231), CurrentOrder.Cabecera.Nombre_Cliente.Trim)
                         End If
                         If MessageBoxPregunta(Mensaje & vbCrLf & vbCrLf & Traduc(4171), Windows.Forms.MessageBoxButtons.YesNo, Windows.Forms.DialogResult.Yes) <> Windows.Forms.DialogResult.Yes Then Exit Sub
                         CobraCash = True

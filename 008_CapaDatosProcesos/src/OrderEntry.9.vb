@@ -374,7 +374,7 @@ Partial Public Class OrderEntry
                 Return
             End If
             ' When ComandaFacturada_Weblink is set, no line can be cancelled.
-            If CurrentOrder.mhb.ComandaFacturada_Weblink Then
+            If CurrentOrder.Cabecera.ComandaFacturada_Weblink Then
                 MessageBoxError(Traducs.Traducs.Traduc(23155), False, False)
                 Return
             End If

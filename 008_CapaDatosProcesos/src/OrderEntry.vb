@@ -27,6 +27,11 @@ Partial Public Class OrderEntry
     Private _lockRecord As CapaUtil.LockRecord
 
     ''' <summary>
+    ''' The order being taken on this terminal.
+    ''' </summary>
+    Public CurrentOrder As Order2
+
+    ''' <summary>
     ''' Only this demo series is Public; the other series are visible inside this class alone.
     ''' </summary>
     Public Const DemoSeriesFS As String = "#FSTPVDEMO"

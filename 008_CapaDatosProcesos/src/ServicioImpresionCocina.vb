@@ -105,14 +105,14 @@ Partial Public Class ServicioImpresionCocina
         ' lineasBorradas are read.
         For Each clave In lineasAnuladas
 
-            If clave.LineaMenu = 0 Then
+            If clave.IdLinea = 0 Then
                 'Articulo
-                For Each linea As DsComandas.Comandas_LineasRow In comandaAnterior.Lin(1).Select(String.Format("Linea = {0}", clave.LineaComanda))
+                For Each linea As DsComandas.Comandas_LineasRow In comandaAnterior.Lin(1).Select(String.Format("Linea = {0}", clave.IdComanda))
                     linea("AnuladaAVoluntad") = True
                 Next
             Else
                 'Menu
-                For Each menu As DsComandas.Comandas_MenusRow In comandaAnterior.Lin(3).Select(String.Format("Linea_Comanda = {0} AND Linea = {1}", clave.LineaComanda, clave.LineaMenu))
+                For Each menu As DsComandas.Comandas_MenusRow In comandaAnterior.Lin(3).Select(String.Format("Linea_Comanda = {0} AND Linea = {1}", clave.IdComanda, clave.IdLinea))
                     menu("AnuladaAVoluntad") = True
                 Next
             End If
@@ -200,8 +200,8 @@ Partial Public Class ServicioImpresionCocina
                         For Each linea As DsComandas.Comandas_LineasRow In comandaAnterior.Lin(1).Select(String.Format("Imp_Aux <> '' AND  {0} = True  AND Nivel_Impresion = {1} AND Tipo_Desglose <> {2} ", "AnuladaAVoluntad", nivel, 1), _ordenLineas)
                             Dim claveLinea As ComandaLines.ClaveLineaComanda = Nothing
                             With claveLinea
-                                .LineaComanda = System.Convert.ToInt32(linea.Linea)
-                                .LineaMenu = 0
+                                .IdComanda = System.Convert.ToInt32(linea.Linea)
+                                .IdLinea = 0
                             End With
                             ' The key must match the ones CompararLineas produced; articles always
                             ' use LineaMenu 0.
@@ -253,8 +253,8 @@ Partial Public Class ServicioImpresionCocina
                         For Each menu As DsComandas.Comandas_MenusRow In comandaAnterior.Lin(3).Select(String.Format("{0} = True AND Imp_Aux <> '' AND Nivel_Impresion = {1}", "AnuladaAVoluntad", nivel), _ordenLineas)
                             Dim claveLinea As ComandaLines.ClaveLineaComanda = Nothing
                             With claveLinea
-                                .LineaComanda = System.Convert.ToInt32(menu.Linea_Comanda)
-                                .LineaMenu = System.Convert.ToInt32(menu.Linea)
+                                .IdComanda = System.Convert.ToInt32(menu.Linea_Comanda)
+                                .IdLinea = System.Convert.ToInt32(menu.Linea)
                             End With
                             If menus.Contains(claveLinea) Then
                                 esSuImpresora = menu.Imp_Aux.Contains(impresora)
@@ -315,8 +315,8 @@ Partial Public Class ServicioImpresionCocina
                     For Each linea As DsComandas.Comandas_LineasRow In comandaAnterior.Lin(1).Select(String.Format("Imp_Aux <> '' AND Tipo_Desglose <> {0}", 1), _ordenLineas)
                         Dim claveLinea As ComandaLines.ClaveLineaComanda = Nothing
                         With claveLinea
-                            .LineaComanda = System.Convert.ToInt32(linea.Linea)
-                            .LineaMenu = 0
+                            .IdComanda = System.Convert.ToInt32(linea.Linea)
+                            .IdLinea = 0
                         End With
                         If articulos.Contains(claveLinea) Then
 
@@ -356,8 +356,8 @@ Partial Public Class ServicioImpresionCocina
                         For Each menu As DsComandas.Comandas_MenusRow In comandaAnterior.Lin(3).Select(String.Format("Imp_Aux <> '' AND Nivel_Impresion = {0}", nivel), _ordenLineas)
                             Dim claveLinea As ComandaLines.ClaveLineaComanda = Nothing
                             With claveLinea
-                                .LineaComanda = System.Convert.ToInt32(menu.Linea_Comanda)
-                                .LineaMenu = System.Convert.ToInt32(menu.Linea)
+                                .IdComanda = System.Convert.ToInt32(menu.Linea_Comanda)
+                                .IdLinea = System.Convert.ToInt32(menu.Linea)
                             End With
 
                             If menus.Contains(claveLinea) Then
@@ -414,8 +414,8 @@ Partial Public Class ServicioImpresionCocina
                         For Each linea As DsComandas.Comandas_LineasRow In comandaActual.Lin(1).Select(String.Format("Imp_Aux <> '' AND Nivel_Impresion = {0}  AND Tipo_Desglose <> {1}", nivel, 1), _ordenLineas)
                             Dim claveLinea As ComandaLines.ClaveLineaComanda = Nothing
                             With claveLinea
-                                .LineaComanda = System.Convert.ToInt32(linea.Linea)
-                                .LineaMenu = 0
+                                .IdComanda = System.Convert.ToInt32(linea.Linea)
+                                .IdLinea = 0
 
                             End With
                             If articulos.Contains(claveLinea) Then
@@ -462,8 +462,8 @@ Partial Public Class ServicioImpresionCocina
                         For Each menu As DsComandas.Comandas_MenusRow In comandaActual.Lin(3).Select(String.Format("Imp_Aux <> '' AND Nivel_Impresion = {0}", nivel), _ordenLineas)
                             Dim claveLinea As ComandaLines.ClaveLineaComanda = Nothing
                             With claveLinea
-                                .LineaComanda = System.Convert.ToInt32(menu.Linea_Comanda)
-                                .LineaMenu = System.Convert.ToInt32(menu.Linea)
+                                .IdComanda = System.Convert.ToInt32(menu.Linea_Comanda)
+                                .IdLinea = System.Convert.ToInt32(menu.Linea)
                             End With
 
                             If menus.Contains(claveLinea) Then

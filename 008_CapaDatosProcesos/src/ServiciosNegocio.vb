@@ -384,7 +384,22 @@ Public Class SalesTree
         Kind2 = 2
         Kind3 = 3
         Kind4 = 4
+
+        Sin_error = None
+        Datos_obligatorios_faltantes = Kind1
+        Rango_numerico_invalido = Kind2
+        Error_en_base_de_datos = Kind3
+        Algunos_suministros_han_causado_errores = Kind4
     End Enum
+
+    Public Sub New(ByVal Tipo As SalesTree.SalesKind)
+        Me.New(Tipo, New List(Of SalesTree.SalesLine))
+    End Sub
+
+    Public Sub New(ByVal Tipo As SalesTree.SalesKind, ByVal Lineas As List(Of SalesTree.SalesLine))
+        _kind = Tipo
+        _lines = Lineas
+    End Sub
 
     Public Class SalesLine
         Private _number As Integer
@@ -469,7 +484,86 @@ Public Class SalesTree
             Code66 = 66
             Code67 = 67
             Code68 = 68
+
+            ''' <summary>
+            ''' The names the price checks use for the same codes.
+            ''' </summary>
+            Sin_Errores = Ok
+            Codigo_Articulo_Invalido = Code1
+            Precio_1_Invalido = Code2
+            Precio_2_Invalido = Code3
+            Precio_3_Invalido = Code4
+            Precio_4_Invalido = Code5
+            Precio_5_Invalido = Code6
+            Dto_Precio_1_Invalido = Code7
+            Dto_Precio_2_invalido = Code8
+            Dto_Precio_3_Invalido = Code9
+            Dto_Precio_4_Invalido = Code10
+            Dto_Precio_5_Invalido = Code11
+            Precio_Base_Combinado_1_Invalido = Code12
+            Precio_Base_Combinado_2_Invalido = Code13
+            Precio_Base_Combinado_3_Invalido = Code14
+            Precio_Base_Combinado_4_Invalido = Code15
+            Precio_Base_Combinado_5_Invalido = Code16
+            Precio_Aux_Combinado_1_Invalido = Code17
+            Precio_Aux_Combinado_2_Invalido = Code18
+            Precio_Aux_Combinado_3_Invalido = Code19
+            Precio_Aux_Combinado_4_Invalido = Code20
+            Precio_Aux_Combinado_5_Invalido = Code21
+            Precio_1_Proporcion_9_Invalido = Code22
+            Precio_3_Proporcion_9_Invalido = Code23
+            Precio_4_Proporcion_9_Invalido = Code24
+            Precio_5_Proporcion_9_Invalido = Code25
+            Precio_1_Proporcion_3_Invalido = Code26
+            Precio_3_Proporcion_3_Invalido = Code27
+            Precio_4_Proporcion_3_Invalido = Code28
+            Precio_5_Proporcion_3_Invalido = Code29
+            Precio_1_Proporcion_4_Invalido = Code30
+            Precio_3_Proporcion_4_Invalido = Code31
+            Precio_4_Proporcion_4_Invalido = Code32
+            Precio_5_Proporcion_4_Invalido = Code33
+            Precio_1_Proporcion_5_Invalido = Code34
+            Precio_3_Proporcion_5_Invalido = Code35
+            Precio_4_Proporcion_5_Invalido = Code36
+            Precio_5_Proporcion_5_Invalido = Code37
+            Precio_1_Proporcion_6_Invalido = Code38
+            Precio_3_Proporcion_6_Invalido = Code39
+            Precio_4_Proporcion_6_Invalido = Code40
+            Precio_5_Proporcion_6_Invalido = Code41
+            Precio_1_Proporcion_7_Invalido = Code42
+            Precio_3_Proporcion_7_Invalido = Code43
+            Precio_4_Proporcion_7_Invalido = Code44
+            Precio_5_Proporcion_7_Invalido = Code45
+            Precio_1_Proporcion_8_Invalido = Code46
+            Precio_Rebajas_1_Invalido = Code47
+            Precio_Rebajas_2_Invalido = Code48
+            Precio_Rebajas_3_Invalido = Code49
+            Dto_Rebajas_1_Invalido = Code50
+            Dto_Rebajas_2_Invalido = Code51
+            Dto_Rebajas_3_Invalido = Code52
+            Articulo_no_existente = Code53
         End Enum
+
+        Public Sub New(ByVal CodigoElemento As Long, ByVal Indice As Integer)
+            _amount = CodigoElemento
+            _number = Indice
+            _statuses = New List(Of SalesTree.SalesLine.LineStatus)
+        End Sub
+
+        ''' <summary>
+        ''' The article code the line checks.
+        ''' </summary>
+        Public ReadOnly Property CodigoElemento As Long
+            Get
+                Return CLng(_amount)
+            End Get
+        End Property
+
+        Public ReadOnly Property ListaErrores As List(Of SalesTree.SalesLine.LineStatus)
+            Get
+                Return _statuses
+            End Get
+        End Property
     End Class
 End Class
 
