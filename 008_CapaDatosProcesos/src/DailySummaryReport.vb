@@ -327,7 +327,7 @@ Partial Public Class SalesReports3
             Dim Italicaos As Integer
             Dim ImporteTotalFp As Decimal
 
-            DtFormasPagoNuevo = DocumentoVenta.getFormasPago(StWhere)
+            DtFormasPagoNuevo = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(StWhere)
             TotalFP = 0
             For Each Documento In DtDocFP.Select()
                 ImporteTotalFp = 0

@@ -1760,4 +1760,73 @@ Partial Public Class DocumentoVenta
         Return Datos
     End Function
 
+#Region "Consultas"
+    ''' <summary>
+    ''' The document number as it is printed and searched: the series followed by the number padded
+    ''' to 8 digits, so Serie "A" with Numero 42 gives "A00000042".
+    ''' </summary>
+    Public Shared Function NumeroDocumento(ByVal Serie As String, ByVal Numero As Decimal) As String
+        Return Serie & Numero.ToString("0").PadLeft(8, "0"c)
+    End Function
+
+    ''' <summary>
+    ''' Reads the document with that series and number, with all its tables. A missing document
+    ''' comes back empty (HayDatos False).
+    ''' </summary>
+    Public Shared Function gyg(ByVal Serie As String, ByVal Numero As Decimal) As DocumentoVenta
+        Dim Documento As New DocumentoVenta(True, True, True, True, True, True, True, True)
+        Documento.Leer(Serie, Numero)
+        Return Documento
+    End Function
+
+    ''' <summary>
+    ''' The total of the documents of type Tipo of a terminal's day, of shift Turno when it is
+    ''' above 0.
+    ''' </summary>
+    Public Shared Function ImportePorTipo(ByVal Tipo As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Turno As Decimal) As Decimal
+        Return ValorDelTurno("SUM(Total_Con_Propina)", Tipo, Fecha, Terminal, Turno)
+    End Function
+
+    ''' <summary>
+    ''' The first and last document numbers of those documents, 0 when there are none.
+    ''' </summary>
+    Public Shared Function NumeroInicial(ByVal Tipo As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Turno As Decimal) As Decimal
+        Return ValorDelTurno("MIN(Numero)", Tipo, Fecha, Terminal, Turno)
+    End Function
+
+    Public Shared Function NumeroFinal(ByVal Tipo As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Turno As Decimal) As Decimal
+        Return ValorDelTurno("MAX(Numero)", Tipo, Fecha, Terminal, Turno)
+    End Function
+
+    Private Shared Function ValorDelTurno(ByVal Expresion As String, ByVal Tipo As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Turno As Decimal) As Decimal
+        Dim Parametros As New List(Of SqlClient.SqlParameter) From {
+            New SqlClient.SqlParameter("@Tipo", Tipo),
+            New SqlClient.SqlParameter("@Fecha", Fecha.Date),
+            New SqlClient.SqlParameter("@Terminal", Terminal)}
+        Dim Sql As String = "SELECT " & Expresion & " FROM Documentos_Cabecera WHERE Tipo = @Tipo AND Fecha = @Fecha AND Terminal = @Terminal"
+        If Turno > 0 Then
+            Sql &= " AND Turno = @Turno"
+            Parametros.Add(New SqlClient.SqlParameter("@Turno", Turno))
+        End If
+
+        Dim Ta As New zTableAdapter
+        Dim Valor As Object = Ta.EjecutarEscalarConParametros(Sql, Parametros)
+        If Valor Is Nothing OrElse IsDBNull(Valor) Then Return 0
+        Return CDec(Valor)
+    End Function
+
+    ''' <summary>
+    ''' The payment rows of the documents whose header meets Condicion (a WHERE on
+    ''' Documentos_Cabecera).
+    ''' </summary>
+    Public Shared Function Obtener_Filas_FormasPago_Nuevo(ByVal Condicion As String) As DsInformesPuente.DtFormasPagoNuevoDataTable
+        Dim Tabla As New DsInformesPuente.DtFormasPagoNuevoDataTable
+        Dim Ta As New zTableAdapter
+        Ta.FillMasivo(Tabla, "Documentos_Pagos.*",
+                      "Documentos_Pagos INNER JOIN Documentos_Cabecera ON Documentos_Pagos.Serie = Documentos_Cabecera.Serie AND Documentos_Pagos.Numero = Documentos_Cabecera.Numero",
+                      Condicion, "Documentos_Pagos.Serie, Documentos_Pagos.Numero, Documentos_Pagos.Linea", True, True)
+        Return Tabla
+    End Function
+#End Region
+
 End Class

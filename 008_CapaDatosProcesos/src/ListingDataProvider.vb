@@ -65,7 +65,7 @@ Partial Public Class SalesReports3
             Ta.FillMasivo(tablaFormasPago, "*", "FormasDePago", "", "", False, True, "")
             ' Payments use the same filter, so they cover the same terminals, dates and shift as
             ' the headers.
-            pagos = DocumentoVenta.ObtenerFormasPago(filtro)
+            pagos = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(filtro)
 
             ' Tax slots are filled in order of first appearance, which allows at most 100 distinct
             ' rates per terminal. Payment arrays are indexed directly by the Forma_Pago code, so

@@ -379,7 +379,7 @@ Partial Public Class SalesReports3
             Ta.FillMasivo(tFormasDePago, "*", "FormasDePago", "", "", False, True, "")
             ' Payments are read with the same filter as the documents, so both cover the same
             ' terminals and dates.
-            DtFP = DocumentoVenta.dtPagos(Orden)
+            DtFP = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(Orden)
             ReDim TotalesIva(99)
             ReDim TotalesFp(99)
             ReDim TotalesImporte(99)

@@ -596,7 +596,7 @@ Partial Public Class NativeInvoiceDocument
                 ' Lines are numbered from 1.
                 lf.Linea = zz + 1
                 lf.Importe = _ListaVtos(zz).Importe
-                lf.Vencimiento = _ListaVtos(zz).Vencimiento
+                lf.Fecha = _ListaVtos(zz).Vencimiento
 
                 ' Collection fields start empty, and FechaMinima marks the installment as not yet
                 ' paid.

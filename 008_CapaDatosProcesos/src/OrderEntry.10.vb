@@ -111,10 +111,10 @@ Partial Public Class OrderEntry
                 ' is shown.
                 If Not document.HayDatos() Then
                     If Not ConfigContext.qhr(series) Then
-                        MessageBoxError(String.Format(Traducs.Traducs.Traduc(21943), DocumentoVenta.gyo(series, number)), False, False)
+                        MessageBoxError(String.Format(Traducs.Traducs.Traduc(21943), DocumentoVenta.NumeroDocumento(series, number)), False, False)
                         Return
                     End If
-                    MessageBoxError(String.Format(Traducs.Traducs.Traduc(21944), DocumentoVenta.gyo(series, number)), False, False)
+                    MessageBoxError(String.Format(Traducs.Traducs.Traduc(21944), DocumentoVenta.NumeroDocumento(series, number)), False, False)
                     Return
                 End If
                 ' Tipo is held as Decimal and goes through Integer to reach the enum.
@@ -269,7 +269,7 @@ Partial Public Class OrderEntry
                                 If Not ota(creditSeries, docType = CapaUtil.ModTiposTpv.TiposDocumento.Abono, cardDocumentNumber) Then
                                     Return
                                 End If
-                                cardReference = DocumentoVenta.gyo(creditSeries, cardDocumentNumber)
+                                cardReference = DocumentoVenta.NumeroDocumento(creditSeries, cardDocumentNumber)
                             End If
                             ' With one card payment, Yes refunds to the card through oss with the
                             ' original Referencia_Visa. No lets the user pick another payment

@@ -1395,7 +1395,7 @@ Partial Public Class OrderEntry
                 ' downgraded to delivery notes.
                 Dim pAvisoFactura As DocumentNumberedHandler = _saleLineAdded
                 If pAvisoFactura IsNot Nothing Then
-                    pAvisoFactura.Invoke(pFacturaNativa.RegistroFactura.Serie, CInt(pFacturaNativa.RegistroFactura.Num_Factura), pDocVenta.Item2.RegistroFactura.Total_Con_Propina)
+                    pAvisoFactura.Invoke(pFacturaNativa.RegistroFactura.Serie, CInt(pFacturaNativa.RegistroFactura.Num_Factura), pDocVenta.Item2.Cabecera.Total_Con_Propina)
                 End If
             End If
 

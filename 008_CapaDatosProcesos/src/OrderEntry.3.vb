@@ -221,7 +221,7 @@ Partial Public Class OrderEntry
             If Not ReserveReferenceNumber(serieFinal, tipoDocumento = TiposDocumento.Encargo, numeroReferencia) Then
                 Return False
             End If
-            referenciaNumero = DocumentoVenta.gyo(serieFinal, numeroReferencia)
+            referenciaNumero = DocumentoVenta.NumeroDocumento(serieFinal, numeroReferencia)
         End If
 
         If Not ValidateCreditLines(documento) Then

@@ -41,7 +41,7 @@ Public Class DocumentSummaryReport
         ' when the terminal number changes, so all rows of one terminal must come together.
         Ta.FillMasivo(DtDocCabe1, "Serie,Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5,Total_Documento,Fecha,Comensales,Hora_Cierre", "Documentos_Cabecera", P_Select, "Terminal,Fecha,Numero")
         Ta.FillMasivo(CsFormasDePago, "*", "FormasDePago")
-        DrTarjetasColectivas = DocumentoVenta.SerieTarjetasColectivas(P_Select)
+        DrTarjetasColectivas = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(P_Select)
 
 
         ' Each array has one hundred slots. VAT slots fill in the order rates first appear, and

@@ -90,7 +90,7 @@ Partial Public Class PaymentMethodListing
 
 
         ' Payments are read with the same filter as the headers, so both cover the same documents.
-        Dim DtFpNuevo As DsInformesPuente.DtFormasPagoNuevoDataTable = DocumentoVenta.gzn(StrSQL)
+        Dim DtFpNuevo As DsInformesPuente.DtFormasPagoNuevoDataTable = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(StrSQL)
 
         ' These arrays are indexed directly by payment method code, so codes run from 0 to 99. A
         ' code above 99 throws IndexOutOfRangeException. Slot 0 is never written out, because the

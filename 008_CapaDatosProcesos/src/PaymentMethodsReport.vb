@@ -27,7 +27,7 @@ Partial Class SalesReports
             Else
                 sql_FP = "Documentos_Cabecera.Tipo <> 4 AND Documentos_Cabecera.Terminal >= " & ParametroSQL("TerminalInicial") & " AND Documentos_Cabecera.Terminal <= " & ParametroSQL("TerminalFinal") & " AND " & vForward_Fecha & ParametroSQL("FechaInicial") & " AND " & vBack_Fecha & ParametroSQL("FechaFinal") & " AND Documentos_Cabecera.Turno = " & ParametroSQL("Turno")
             End If
-            Tabla_Formas_Pago_Nuevo = DocumentoVenta.LoadPayments(sql_FP)
+            Tabla_Formas_Pago_Nuevo = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(sql_FP)
 
             Id_Dt_Formas_Pago = -1
             'Cogemos las Formas de Pago que tenemos en Resumen de Cierre

@@ -165,7 +165,7 @@ Partial Public Class SalesReports
 
             ' This gets the same filter as the header fill, so payment rows can be matched to
             ' these documents by Serie and Numero.
-            dtPagos = DocumentoVenta.gzn(xSQL)
+            dtPagos = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(xSQL)
 
             Dim xAgrupado As Decimal
 

@@ -98,7 +98,7 @@ Public Class SalesReports
                 " AND Documentos_Cabecera.Fecha >= " & ParametroSQL("FechaInicial") &
                 " AND Documentos_Cabecera.Fecha <= " & ParametroSQL("FechaFinal")
 
-            TaFormasPago = DocumentoVenta.gzn(SqlDocs)
+            TaFormasPago = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(SqlDocs)
 
             ' The filter is off only when the range spans 0 to 99.
             If ParametroDec("MedioCobroInicialTpv") > 0 OrElse ParametroDec("MedioCobroFinalTpv") < 99 Then

@@ -56,7 +56,7 @@ Partial Public Class SalesReports
 
             ' The tickets use the same filter, so payments cover the same documents as the VAT
             ' figures.
-            TablaTickets = DocumentoVenta.gzn(Condicion)
+            TablaTickets = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(Condicion)
 
             'Recopilo las formas de pago ordenadas
             Dim FpFp() As Decimal = Nothing

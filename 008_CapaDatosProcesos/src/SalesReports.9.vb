@@ -115,7 +115,7 @@ Partial Public Class SalesReports
 
             ' The payment lookup receives the same filter as the documents, including the shift
             ' condition when one is set.
-            frmFormasPago = DocumentoVenta.gzn(strWhere)
+            frmFormasPago = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(strWhere)
 
             lista = dtTickets.Select()
 

@@ -55,7 +55,7 @@ Public Class VatBreakdownReport
         'SE CREA LA TABLA VIRTUAL
         Ta.FillMasivo(CType(DtDocumentos, DataTable), "*", "Documentos_Cabecera", Consulta, "Fecha,Serie,Numero", False, True, "")
 
-        DtFormasPagoNuevo = DocumentoVenta.gzn(Consulta)
+        DtFormasPagoNuevo = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(Consulta)
 
         TFecha = -1
         TTerminal = -1

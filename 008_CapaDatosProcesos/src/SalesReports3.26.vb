@@ -263,21 +263,21 @@ Partial Public Class SalesReports3
             If oCierre.Leer(dTerminal, dFecha) Then
 
                 'Ventas Contado
-                dNumAperturas(1) = DocumentoVenta.gze(1D, dFecha, dTerminal, iTurno)
-                iPersonas(1) = Convert.ToInt32(DocumentoVenta.gzf(1D, dFecha, dTerminal, iTurno))
-                iPersonas(2) = Convert.ToInt32(DocumentoVenta.gzg(1D, dFecha, dTerminal, iTurno))
+                dNumAperturas(1) = DocumentoVenta.ImportePorTipo(1D, dFecha, dTerminal, iTurno)
+                iPersonas(1) = Convert.ToInt32(DocumentoVenta.NumeroInicial(1D, dFecha, dTerminal, iTurno))
+                iPersonas(2) = Convert.ToInt32(DocumentoVenta.NumeroFinal(1D, dFecha, dTerminal, iTurno))
                 'Crédito
-                dNumAperturas(4) = DocumentoVenta.gze(6D, dFecha, dTerminal, iTurno)
-                iPersonas(3) = Convert.ToInt32(DocumentoVenta.gzf(6D, dFecha, dTerminal, iTurno))
-                iPersonas(4) = Convert.ToInt32(DocumentoVenta.gzg(6D, dFecha, dTerminal, iTurno))
+                dNumAperturas(4) = DocumentoVenta.ImportePorTipo(6D, dFecha, dTerminal, iTurno)
+                iPersonas(3) = Convert.ToInt32(DocumentoVenta.NumeroInicial(6D, dFecha, dTerminal, iTurno))
+                iPersonas(4) = Convert.ToInt32(DocumentoVenta.NumeroFinal(6D, dFecha, dTerminal, iTurno))
                 'A Cuenta
-                dNumAperturas(7) = DocumentoVenta.gze(2D, dFecha, dTerminal, iTurno)
-                iPersonas(5) = Convert.ToInt32(DocumentoVenta.gzf(2D, dFecha, dTerminal, iTurno))
-                iPersonas(6) = Convert.ToInt32(DocumentoVenta.gzg(2D, dFecha, dTerminal, iTurno))
+                dNumAperturas(7) = DocumentoVenta.ImportePorTipo(2D, dFecha, dTerminal, iTurno)
+                iPersonas(5) = Convert.ToInt32(DocumentoVenta.NumeroInicial(2D, dFecha, dTerminal, iTurno))
+                iPersonas(6) = Convert.ToInt32(DocumentoVenta.NumeroFinal(2D, dFecha, dTerminal, iTurno))
                 'Bonos
-                dNumAperturas(19) = DocumentoVenta.gze(5D, dFecha, dTerminal, iTurno)
-                iPersonas(7) = Convert.ToInt32(DocumentoVenta.gzf(5D, dFecha, dTerminal, iTurno))
-                iPersonas(8) = Convert.ToInt32(DocumentoVenta.gzg(5D, dFecha, dTerminal, iTurno))
+                dNumAperturas(19) = DocumentoVenta.ImportePorTipo(5D, dFecha, dTerminal, iTurno)
+                iPersonas(7) = Convert.ToInt32(DocumentoVenta.NumeroInicial(5D, dFecha, dTerminal, iTurno))
+                iPersonas(8) = Convert.ToInt32(DocumentoVenta.NumeroFinal(5D, dFecha, dTerminal, iTurno))
 
                 ' The two branches fill different slots. In the second one slot 12 holds the count
                 ' (Recuento) instead of cheques, slots 13 and 20 stay 0, and slot 11 is filled

@@ -210,7 +210,7 @@ Partial Public Class SalesReports3
             Ta.FillMasivo(azbt, "Serie,Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5,Total_Documento" & ",Fecha,Comensales", "Documentos_Cabecera", filter, "Terminal,Fecha,Numero", False, True, "")
             Ta.FillMasivo(paymentForms, "*", "FormasDePago", "", "", False, True, "")
 
-            payments = DocumentoVenta.gzn(filter)
+            payments = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(filter)
 
             Dim vatRates(99) As Decimal
             Dim vatBases(99) As Decimal

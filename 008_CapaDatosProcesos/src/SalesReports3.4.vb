@@ -289,7 +289,7 @@ Partial Public Class SalesReports3
 
             ' Formas de pago
             Me.Ta.FillMasivo(DtTabla, "*", "FormasDePago", "", "", False, True, "")
-            dtFpNuevo = DocumentoVenta.FormasDePagoJoinDBGestionGP(Filtro)
+            dtFpNuevo = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(Filtro)
 
 
             Dim GrupoIvaFp(99) As Decimal

@@ -70,7 +70,7 @@ Partial Public Class SalesReports3
         ' sets cover the same documents.
         Ta.FillMasivo(azjh, "*", "Documentos_Cabecera", vSQLGenerar, "Terminal,Fecha,Numero", False, True, "")
 
-        dt = DocumentoVenta.gzn(vSQLGenerar)
+        dt = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(vSQLGenerar)
 
 
         Dim vF As Decimal() = Nothing

@@ -95,7 +95,7 @@ Partial Public Class SalesReports3
             Dim DesFPago As String = ""
 
             Ta.FillMasivo(FormasDePago, "*", "FormasDePago", "", "", False, True)
-            Pagos = DocumentoVenta.gzn(ClausulaWhere)
+            Pagos = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(ClausulaWhere)
             ' Payment codes index these arrays directly, so every Forma_Pago must lie in 0..99.
             ' Each array has 100 elements, with upper bound 99.
             Forma = New Decimal(99) {}

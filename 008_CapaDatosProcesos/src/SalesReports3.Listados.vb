@@ -28,18 +28,18 @@ Partial Public Class SalesReports3
             ' If the closing cannot be read, no table is filled or bound.
             If Caja.Leer(TermSel, fechaSel) Then
                 'TRANSACCIONES
-                prmRst(1) = DocumentoVenta.Turno_Transacciones(CInt(1), fechaSel, TermSel, TurnoSel)
-                prmRstInt(1) = Convert.ToInt32(DocumentoVenta.Turno_DesdeNum(CInt(1), fechaSel, TermSel, TurnoSel))
-                prmRstInt(2) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(1), fechaSel, TermSel, TurnoSel))
-                prmRst(4) = DocumentoVenta.Turno_Transacciones(CInt(6), fechaSel, TermSel, TurnoSel)
-                prmRstInt(3) = Convert.ToInt32(DocumentoVenta.Turno_DesdeNum(CInt(6), fechaSel, TermSel, TurnoSel))
-                prmRstInt(4) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(6), fechaSel, TermSel, TurnoSel))
-                prmRst(7) = DocumentoVenta.Turno_Transacciones(CInt(2), fechaSel, TermSel, TurnoSel)
-                prmRstInt(5) = Convert.ToInt32(DocumentoVenta.Turno_DesdeNum(CInt(2), fechaSel, TermSel, TurnoSel))
-                prmRstInt(6) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(2), fechaSel, TermSel, TurnoSel))
-                prmRst(19) = DocumentoVenta.Turno_Transacciones(CInt(5), fechaSel, TermSel, TurnoSel)
-                prmRstInt(7) = Convert.ToInt32(DocumentoVenta.Turno_DesdeNum(CInt(5), fechaSel, TermSel, TurnoSel))
-                prmRstInt(8) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(5), fechaSel, TermSel, TurnoSel))
+                prmRst(1) = DocumentoVenta.ImportePorTipo(CInt(1), fechaSel, TermSel, TurnoSel)
+                prmRstInt(1) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(1), fechaSel, TermSel, TurnoSel))
+                prmRstInt(2) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(1), fechaSel, TermSel, TurnoSel))
+                prmRst(4) = DocumentoVenta.ImportePorTipo(CInt(6), fechaSel, TermSel, TurnoSel)
+                prmRstInt(3) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(6), fechaSel, TermSel, TurnoSel))
+                prmRstInt(4) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(6), fechaSel, TermSel, TurnoSel))
+                prmRst(7) = DocumentoVenta.ImportePorTipo(CInt(2), fechaSel, TermSel, TurnoSel)
+                prmRstInt(5) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(2), fechaSel, TermSel, TurnoSel))
+                prmRstInt(6) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(2), fechaSel, TermSel, TurnoSel))
+                prmRst(19) = DocumentoVenta.ImportePorTipo(CInt(5), fechaSel, TermSel, TurnoSel)
+                prmRstInt(7) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(5), fechaSel, TermSel, TurnoSel))
+                prmRstInt(8) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(5), fechaSel, TermSel, TurnoSel))
 
                 If AppConfiguration.ArqueoDetallado() Then
                     Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))

@@ -83,7 +83,7 @@ Partial Public Class SalesReports3
 
 			'Leemos todos los pagos de la condicion
 
-			DsImportesPagos = DocumentoVenta.ImportesPagosFormasPago(Condicion)
+			DsImportesPagos = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(Condicion)
 
 			Total = 0
 			Total_Pagos = 0
