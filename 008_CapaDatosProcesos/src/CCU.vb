@@ -15,6 +15,20 @@ Partial Public Class HeaderFieldValidator
     Inherits zMantenimiento
 
     ''' <summary>
+    ''' The vending terminal's settings row being edited.
+    ''' </summary>
+    Public TerminalConfig As DsConfig_Vending.Config_VendingRow
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New DsConfig_Vending().Config_Vending)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        TerminalConfig = DirectCast(dr, DsConfig_Vending.Config_VendingRow)
+    End Sub
+
+    ''' <summary>
     ''' Aqui se validaran todos los procesos de valoraciones de campos de cabecera
     ''' </summary>
     ''' <param name="c">Columna que se esta validando del datatable correspondiente</param>
@@ -244,6 +258,27 @@ End Class
 
 Partial Public Class LineFieldCalculator
     Inherits zMantenimiento
+
+    ''' <summary>
+    ''' The purchase order header and the order line being edited (Lin(1)).
+    ''' </summary>
+    Public CabeceraPedido As CapaDatos_Stocks.DsPedidos.Pedidos_CabeceraRow
+    Public LineaPedido As CapaDatos_Stocks.DsPedidos.Pedidos_LineasRow
+
+    Public Sub New()
+        MyBase.New(0)
+        Dim Ds As New CapaDatos_Stocks.DsPedidos
+        EnlaceCabecera(Ds.Pedidos_Cabecera)
+        EnlaceLineas(1, Ds.Pedidos_Lineas)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        CabeceraPedido = DirectCast(dr, CapaDatos_Stocks.DsPedidos.Pedidos_CabeceraRow)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoLineas(nTabla As Integer, ByRef dr As DataRow)
+        If nTabla = 1 Then LineaPedido = DirectCast(dr, CapaDatos_Stocks.DsPedidos.Pedidos_LineasRow)
+    End Sub
 
     ''' <summary>
     ''' Only order lines, nLin = 1, are recalculated. Each column change recomputes just the fields

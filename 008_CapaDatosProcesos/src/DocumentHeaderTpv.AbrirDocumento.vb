@@ -56,6 +56,8 @@ Public Class DocumentHeader
     Public IsSynced As Boolean
     Public ExternalReference As String
     Public IsExported As Boolean
+    Public SendByEmail As Boolean
+    Public PaymentMethodCode As Decimal
     'INDICA QUE SE PRODUCE ALGUN ERROR FATAL (NO HAY STOCK DE TODAS LAS UNIDADES)
     Private hasFatalError As Boolean
 
@@ -89,6 +91,13 @@ Public Class DocumentHeader
         End Get
 
     End Property
+
+    ''' <summary>
+    ''' A copy of Origen with the same values; the Lines list is shared, not copied.
+    ''' </summary>
+    Public Shared Function Clonar(ByVal Origen As DocumentHeader) As DocumentHeader
+        Return DirectCast(Origen.MemberwiseClone(), DocumentHeader)
+    End Function
 
     Public Property IsReadOnly() As Boolean
         Get

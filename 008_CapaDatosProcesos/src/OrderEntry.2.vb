@@ -326,7 +326,7 @@ Partial Public Class OrderEntry
             .IsFiscal = False
             ' Email is requested only when the option is visible, an email configuration code
             ' above 0 exists and the customer IsPrinted.
-            .SendEmail = _configuration.Parametros.VisualizarOpcion_EnviosEmail AndAlso
+            .SendByEmail = _configuration.Parametros.VisualizarOpcion_EnviosEmail AndAlso
                 _configuration.Parametros.Codigo_Config_Email > 0 AndAlso
                 pMensajesAuxiliaresCruzado.IsPrinted
             .TipAmount = pImporteEntregado
@@ -1062,13 +1062,13 @@ Partial Public Class OrderEntry
                 If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
                     If SeriesChecker.SerieBloqueada(pComandaSerie.Item1, SeriesChecker.TipoDoc.Facturas) Then
                         MessageBoxError(Traducs.Traducs.Traduc(14522) &
-                                        String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.Albaran.Serie, MantenimientoAlbaran.Albaran.Num_Albaran), False, False)
+                                        String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.CabeceraActual.Serie, MantenimientoAlbaran.CabeceraActual.Num_Albaran), False, False)
                         eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
                     Else
                         Dim pErrorFactura As String = MantenimientoAlbaran.Facturar(_sessionDate, pFacturaNativa, TerminalNumber, pImporteFactura)
                         If pErrorFactura <> "" Then
                             MessageBoxError(Traducs.Traducs.Traduc(9905) & vbCrLf & pErrorFactura & vbCrLf &
-                                            String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.Albaran.Serie, MantenimientoAlbaran.Albaran.Num_Albaran), False, False)
+                                            String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.CabeceraActual.Serie, MantenimientoAlbaran.CabeceraActual.Num_Albaran), False, False)
                             eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
                         End If
                     End If
@@ -1327,13 +1327,13 @@ Partial Public Class OrderEntry
                 End If
                 ' The email flag moves to the invoice and is cleared on the delivery-note header,
                 ' so the per-document email below is not sent for the delivery note.
-                pCabeceraFactura.SendEmail = pVariablesAuxiliaresCalendar.SendEmail
-                pVariablesAuxiliaresCalendar.SendEmail = False
+                pCabeceraFactura.SendByEmail = pVariablesAuxiliaresCalendar.SendByEmail
+                pVariablesAuxiliaresCalendar.SendByEmail = False
                 pMensajeFactura = ""
                 pEsAviso = True
                 pFacturador.Facturar(pPagosFactura, pDocVenta.Item2.Cabecera.Terminal, Date.Today, _sessionDate, pMensajeFactura, True, pCabeceras,
                                      pNumeroFactura, pEsAviso, pDocVenta.Item2.Cabecera.IVA_Incluido, pCabeceraFactura.TipAmount,
-                                     pCabeceraFactura.ChangeAmount, pCabeceraFactura.SendEmail)
+                                     pCabeceraFactura.ChangeAmount, pCabeceraFactura.SendByEmail)
                 If pMensajeFactura <> "" Then
                     ' pEsAviso set by Facturar picks the prefix: a warning with the invoice
                     ' number, or an error with the delivery-note number.
@@ -1388,7 +1388,7 @@ Partial Public Class OrderEntry
             ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
                 Dim pAvisoAlbaran As DocumentNumberedHandler = _saleLineAdded
                 If pAvisoAlbaran IsNot Nothing Then
-                    pAvisoAlbaran.Invoke(MantenimientoAlbaran.Albaran.Serie, CInt(MantenimientoAlbaran.Albaran.Num_Albaran), pDocVenta.Item2.Cabecera.Total_Con_Propina)
+                    pAvisoAlbaran.Invoke(MantenimientoAlbaran.CabeceraActual.Serie, CInt(MantenimientoAlbaran.CabeceraActual.Num_Albaran), pDocVenta.Item2.Cabecera.Total_Con_Propina)
                 End If
             Else
                 ' Reached only for native invoices that did not fail, because failures were
@@ -1434,7 +1434,7 @@ Partial Public Class OrderEntry
                     End If
                 End If
                 ' Email is sent only when there is a single document.
-                If pVariablesAuxiliaresCalendar.SendEmail AndAlso pDocumentos.Count = 1 Then
+                If pVariablesAuxiliaresCalendar.SendByEmail AndAlso pDocumentos.Count = 1 Then
                     ImprimirDocumento(pDocVenta.Item2, pImpresion, pImporteImpresion, True, False, False, False, True)
                 End If
             Else
@@ -1444,7 +1444,7 @@ Partial Public Class OrderEntry
                     Dim pNumFacturaImpresion As Integer = MantenimientoAlbaran.ObtenerNumeroFactura()
                     ImprimirFactura(pFacturaNativa, pNumFacturaImpresion)
                 End If
-                If pVariablesAuxiliaresCalendar.SendEmail AndAlso pFacturaNativa IsNot Nothing Then
+                If pVariablesAuxiliaresCalendar.SendByEmail AndAlso pFacturaNativa IsNot Nothing Then
                     EnviarFacturaEmail(pFacturaNativa)
                 End If
             End If
@@ -1535,7 +1535,7 @@ Partial Public Class OrderEntry
                     End If
                 Else
                     If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
-                        pTotalVenta = MantenimientoAlbaran.Albaran.Total_Albaran
+                        pTotalVenta = MantenimientoAlbaran.CabeceraActual.Total_Albaran
                     End If
                     If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
                         pTotalVenta = pFacturaNativa.RegistroFactura.Total_Factura
@@ -1593,7 +1593,7 @@ Partial Public Class OrderEntry
                 pNumDocumento = pDocVenta.Item2.Cabecera.Numero
             Else
                 If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
-                    pNumeroDocumentoFinal = "AL " & MantenimientoAlbaran.Albaran.Serie & "-" & MantenimientoAlbaran.Albaran.Num_Albaran.ToString()
+                    pNumeroDocumentoFinal = "AL " & MantenimientoAlbaran.CabeceraActual.Serie & "-" & MantenimientoAlbaran.CabeceraActual.Num_Albaran.ToString()
                 Else
                     pNumeroDocumentoFinal = "FR " & pFacturaNativa.RegistroFactura.Serie & "-" & pFacturaNativa.RegistroFactura.Num_Factura.ToString()
                 End If

@@ -32,6 +32,12 @@ Partial Public Class OrderEntry
     Public CurrentOrder As Order2
 
     ''' <summary>
+    ''' The delivery note a native sale is saved as, while it is being created.
+    ''' </summary>
+    Private MantenimientoAlbaran As SalesNoteMaintenance
+    Private ScaleLock As Perifericos.HAL_Balanza
+
+    ''' <summary>
     ''' Only this demo series is Public; the other series are visible inside this class alone.
     ''' </summary>
     Public Const DemoSeriesFS As String = "#FSTPVDEMO"

@@ -17,6 +17,28 @@ Partial Public Class PaymentDistributor
     Private _pagoGeneralRealizado As Boolean
 
     ''' <summary>
+    ''' The amounts of the sale being paid: its total, what is paid so far, what is left and the
+    ''' change to give.
+    ''' </summary>
+    Public Function ImporteTotal() As Decimal
+        Return _total
+    End Function
+
+    Public Function ImportePagado() As Decimal
+        Return _pagado
+    End Function
+
+    Public Function ImportePendiente() As Decimal
+        Return _pendiente
+    End Function
+
+    Public ReadOnly Property ChangeDue As Decimal
+        Get
+            Return _cambio
+        End Get
+    End Property
+
+    ''' <summary>
     ''' Returns the lines for one method id and amount. Every refusal comes back as a single unpaid
     ''' line with the method id in Amount, the amount in Discount and the message in Code; an empty
     ''' Code carries no message.
@@ -27,15 +49,15 @@ Partial Public Class PaymentDistributor
 
             ' Order matters: a zero total or method id 0 forces the amount to zero, and the next
             ' step turns zero into the whole pending amount.
-            If TotalAmount() = Decimal.Zero Then importe = Decimal.Zero
+            If ImporteTotal() = Decimal.Zero Then importe = Decimal.Zero
 
             If formaPago = Decimal.Zero Then importe = Decimal.Zero
 
-            If importe = Decimal.Zero Then importe = PendingAmount()
+            If importe = Decimal.Zero Then importe = ImportePendiente()
 
             ' A general payment with nothing pending, or on a signed ticket, is not split; the
             ' caller gets one unpaid line back.
-            If IsGeneralPayment() AndAlso PendingAmount() = Decimal.Zero Then
+            If IsGeneralPayment() AndAlso ImportePendiente() = Decimal.Zero Then
                 Return New List(Of PaymentLine) From {New PaymentLine() With {.Amount = formaPago, .Discount = importe, .IsPaid = False, .Code = ""}}
             End If
 
@@ -136,7 +158,7 @@ Partial Public Class PaymentDistributor
 
             ' A zero or negative amount on a ticket with a positive total is refused unless
             ' configured, except for Vale_Compra.
-            If TotalAmount() > Decimal.Zero AndAlso importe <= Decimal.Zero AndAlso Not AppConfiguration.AllowZeroPayment() AndAlso Not lFormaPago.SpecialType = CapaUtil.ModTiposTpv.TiposFPEspeciales.Vale_Compra Then
+            If ImporteTotal() > Decimal.Zero AndAlso importe <= Decimal.Zero AndAlso Not AppConfiguration.AllowZeroPayment() AndAlso Not lFormaPago.SpecialType = CapaUtil.ModTiposTpv.TiposFPEspeciales.Vale_Compra Then
                 Return New List(Of PaymentLine) From {New PaymentLine() With {.Amount = formaPago, .Discount = importe, .IsPaid = False, .Code = Traducs.Traducs.Traduc(13771)}}
             End If
 
@@ -153,7 +175,7 @@ Partial Public Class PaymentDistributor
 
             ' Gateway methods charge at least the total: amount 20 with total 50 becomes 50.
             If lTienePasarela Then
-                importe = Math.Max(importe, TotalAmount())
+                importe = Math.Max(importe, ImporteTotal())
             End If
 
             lImporte = importe
@@ -162,9 +184,9 @@ Partial Public Class PaymentDistributor
 
             ' lImporte keeps the tendered amount while lImporteAPagar is capped at pending:
             ' tendered 50 with 30 pending pays 30, and both values reach the method.
-            If importe > PendingAmount() Then
+            If importe > ImportePendiente() Then
                 'No se puede pagar más del precio total
-                lImporteAPagar = PendingAmount()
+                lImporteAPagar = ImportePendiente()
             Else
                 lImporteAPagar = lImporte
             End If
@@ -174,7 +196,7 @@ Partial Public Class PaymentDistributor
             ' equal the original in absolute value: -25 against 25 passes, -20 against 25 is
             ' refused.
             If ((Context.DocumentPayment Is Nothing) OrElse (lFormaPago.Total <> Context.DocumentPayment.Forma_Pago) OrElse (lImporteAPagar > Decimal.Zero)) Then
-                lListaRet = lFormaPago.QueryCharges(lImporteAPagar, lImporte, PendingAmount())
+                lListaRet = lFormaPago.QueryCharges(lImporteAPagar, lImporte, ImportePendiente())
             Else
                 'Es devolucion
                 If Math.Abs(lImporteAPagar) <> Math.Abs(Context.DocumentPayment.Importe_Pago) Then
@@ -201,7 +223,7 @@ Partial Public Class PaymentDistributor
                 ' The drawer opens before the lines are applied, only for a paid first line on an
                 ' IsRefund method when the terminal does not open it after closing. With store
                 ' attendance it stays shut on a zero total.
-                If Not AppConfig.SessionSettings.StoreAttendance OrElse TotalAmount() <> Decimal.Zero Then
+                If Not AppConfig.SessionSettings.StoreAttendance OrElse ImporteTotal() <> Decimal.Zero Then
                     OpenDrawer(lImporteAPagar, lFormaPago.IsCredit)
                 End If
             End If
