@@ -6648,6 +6648,12 @@ CREATE TABLE [dbo].[Recommendations_Ig] (
 )
 GO
 
+CREATE TABLE [dbo].[Regularizaciones_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    CONSTRAINT [PK_Regularizaciones_Cabecera] PRIMARY KEY ([Fecha])
+)
+GO
+
 CREATE TABLE [dbo].[Regularizaciones_Lineas] (
     [Fecha] datetime NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,

@@ -9,6 +9,40 @@ Imports Traducs.Traducs
 Partial Public Class LineItemValidator
     Inherits zMantenimiento
 
+#Region "Declaraciones"
+    Public Cabecera As CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_CabeceraRow
+
+    ''' <summary>
+    ''' The warehouse the screen works on; a new line without one takes it.
+    ''' </summary>
+    Public Almacen As Decimal
+
+    ''' <summary>
+    ''' A stock adjustment of one date: Lin(1) its lines; ConSublineas also links their stock
+    ''' break-down (Lin(2)) and size/colour sub-lines (Lin(3)). Line tables are keyed by Fecha
+    ''' first, as the header is.
+    ''' </summary>
+    Public Sub New(ByVal ConSublineas As Boolean)
+        MyBase.New(0)
+
+        Dim Ds As New CapaDatos_Stocks.DsRegularizaciones
+        EnlaceCabecera(Ds.Regularizaciones_Cabecera)
+        Ds.Regularizaciones_Lineas.PrimaryKey = {Ds.Regularizaciones_Lineas.FechaColumn, Ds.Regularizaciones_Lineas.LineaColumn}
+        EnlaceLineas(1, Ds.Regularizaciones_Lineas)
+        If ConSublineas Then
+            Ds.Regularizaciones_Sublineas.PrimaryKey = {Ds.Regularizaciones_Sublineas.FechaColumn, Ds.Regularizaciones_Sublineas.LineaColumn, Ds.Regularizaciones_Sublineas.SublineaColumn}
+            EnlaceLineas(2, Ds.Regularizaciones_Sublineas)
+            Ds.Regularizaciones_Sublineas_TyC.PrimaryKey = {Ds.Regularizaciones_Sublineas_TyC.FechaColumn, Ds.Regularizaciones_Sublineas_TyC.LineaColumn, Ds.Regularizaciones_Sublineas_TyC.Cod_ArticuloColumn,
+                                                            Ds.Regularizaciones_Sublineas_TyC.D1Column, Ds.Regularizaciones_Sublineas_TyC.D2Column, Ds.Regularizaciones_Sublineas_TyC.D3Column}
+            EnlaceLineas(3, Ds.Regularizaciones_Sublineas_TyC)
+        End If
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Cabecera = DirectCast(dr, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_CabeceraRow)
+    End Sub
+#End Region
+
     ''' <summary>
     ''' Only validation step 1 does anything. Errors come back either through sErr or through
     ''' ActivaError after a PuedoValidar check that carries the message.
@@ -23,12 +57,12 @@ Partial Public Class LineItemValidator
 
             ' A new line takes the form's Almacen only when it has none, so a warehouse already on
             ' the line is kept.
-            If col.ColumnName = "Linea" AndAlso CType(row, DsMovimientos.LineasFacturasRow).IsNull("Almacen") Then
-                CType(row, DsMovimientos.LineasFacturasRow).Almacen = Almacen
+            If col.ColumnName = "Linea" AndAlso CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).IsNull("Almacen") Then
+                CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Almacen = Almacen
             End If
 
             If col.ColumnName = "Coeficiente" Then
-                If CType(row, DsMovimientos.LineasFacturasRow).Coeficiente <= 0 Then
+                If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Coeficiente <= 0 Then
                     sErr = Traduc(5705) 'Debe ser mayor que cero
                 End If
             End If
@@ -40,11 +74,11 @@ Partial Public Class LineItemValidator
 
                 ' An unknown article sets the error and leaves the line's article fields as they
                 ' were.
-                If Not oArt.Leer(CType(row, DsMovimientos.LineasFacturasRow).Cod_Articulo) Then
+                If Not oArt.Leer(CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Cod_Articulo) Then
                     sErr = Traduc(4360)
                 Else
-                    CType(row, DsMovimientos.LineasFacturasRow).PMC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).PMC
-                    CType(row, DsMovimientos.LineasFacturasRow).UPC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).UPC
+                    CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).PMC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).PMC
+                    CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).UPC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).UPC
 
                     ' Taken together, these three rules reject an article only when it is neither
                     ' inventoriable nor composite.
@@ -64,19 +98,19 @@ Partial Public Class LineItemValidator
                     ' this message replaces that one.
                     If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Articulo_Inactivo Then sErr = Traduc(14890) 'Artículo inactivo
 
-                    CType(row, DsMovimientos.LineasFacturasRow).Desglose = bArtEscandallado
-                    CType(row, DsMovimientos.LineasFacturasRow).Articulo_TyC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_TyC
-                    CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_Con_Num_Serie
+                    CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Desglose = bArtEscandallado
+                    CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_TyC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_TyC
+                    CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_NSerie = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_Con_Num_Serie
                     ' Both branches clear Lote and Uds_Lote_Trazabilidad, so changing the article
                     ' always drops any batch already entered.
                     If CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_Trazabilidad Then
-                        CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad = True
-                        CType(row, DsMovimientos.LineasFacturasRow).Lote = ""
-                        CType(row, DsMovimientos.LineasFacturasRow).Uds_Lote_Trazabilidad = 0
+                        CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_Trazabilidad = True
+                        CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Lote = ""
+                        CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Uds_Lote_Trazabilidad = 0
                     Else
-                        CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad = False
-                        CType(row, DsMovimientos.LineasFacturasRow).Lote = ""
-                        CType(row, DsMovimientos.LineasFacturasRow).Uds_Lote_Trazabilidad = 0
+                        CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_Trazabilidad = False
+                        CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Lote = ""
+                        CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Uds_Lote_Trazabilidad = 0
                     End If
                 End If
             End If
@@ -85,22 +119,22 @@ Partial Public Class LineItemValidator
             If AppState.AppSettings.Activar_Trazabilidad Then
                 ' A traceable article must carry a batch, and a non-traceable one must carry none.
                 If PuedoValidar(row, col, Traduc(5700), "Articulo_Trazabilidad", "Lote") Then
-                    If CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad Then
-                        If CType(row, DsMovimientos.LineasFacturasRow).Lote = "" Then ActivaError("")
+                    If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_Trazabilidad Then
+                        If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Lote = "" Then ActivaError("")
                     End If
                 End If
                 If PuedoValidar(row, col, Traduc(5712), "Articulo_Trazabilidad", "Lote") Then
-                    If Not CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad Then
-                        If CType(row, DsMovimientos.LineasFacturasRow).Lote <> "" Then ActivaError("")
+                    If Not CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_Trazabilidad Then
+                        If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Lote <> "" Then ActivaError("")
                     End If
                 End If
                 'para evitar que se repita crear dataline la validación
                 If PuedoValidar(row, col, "[1] ", "Cod_Articulo", "Lote", "Articulo_Trazabilidad") Then
-                    If CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad Then
-                        If CType(row, DsMovimientos.LineasFacturasRow).Lote <> "" Then
+                    If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_Trazabilidad Then
+                        If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Lote <> "" Then
                             ' An empty batch is not looked up here because the first rule above
                             ' already rejects it.
-                            If TraceabilityChecker.BuscarLoteEnMemoria(CType(row, DsMovimientos.LineasFacturasRow).Cod_Articulo, CType(row, DsMovimientos.LineasFacturasRow).Lote) = False Then
+                            If TraceabilityChecker.BuscarLoteEnMemoria(CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Cod_Articulo, CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Lote) = False Then
                                 ActivaError(Traduc(22435)) 'lote solicitado no está actualizado en el cache de lecturas
                             End If
                         End If
@@ -111,20 +145,20 @@ Partial Public Class LineItemValidator
             If AppState.AppSettings.Activar_NumerosDeSerie Then
                 ' A serial-numbered article moves exactly one unit per line, either in (1) or out
                 ' (-1).
-                If PuedoValidar(row, col, Traduc(8682), "Articulo_NSerie", "UdsCoef") AndAlso CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie AndAlso CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> 1 AndAlso CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> -1 Then ActivaError("") 'Si el artículo requiere núm. de serie el coef. debe ser uno
+                If PuedoValidar(row, col, Traduc(8682), "Articulo_NSerie", "UdsCoef") AndAlso CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_NSerie AndAlso CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).UdsCoef <> 1 AndAlso CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).UdsCoef <> -1 Then ActivaError("") 'Si el artículo requiere núm. de serie el coef. debe ser uno
                 If PuedoValidar(row, col, Traduc(5715), "Articulo_NSerie", "N_Serie") Then
-                    If Not CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie AndAlso CType(row, DsMovimientos.LineasFacturasRow).N_Serie <> "" Then
+                    If Not CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_NSerie AndAlso CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).N_Serie <> "" Then
                         ActivaError("") 'Este artículo no acepta número de serie
                     End If
                 End If
                 If PuedoValidar(row, col, Traduc(8683), "Articulo_NSerie", "N_Serie") Then
-                    If CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie AndAlso CType(row, DsMovimientos.LineasFacturasRow).N_Serie = "" Then
+                    If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_NSerie AndAlso CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).N_Serie = "" Then
                         ActivaError("") 'Este artículo requiere un número de serie
                     End If
                 End If
 
                 If PuedoValidar(row, col, "[2] ", "Cod_Articulo", "N_Serie", "UdsCoef", "Articulo_NSerie") Then
-                    If CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie Then
+                    If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_NSerie Then
                         ' The full serial-number check is left to SerialNumberValidator, and any
                         ' message it returns is raised as is.
                         Dim sMensaje As String = SerialNumberValidator.ValidarNumeroSerie(CType(row, DataRow), False)
@@ -140,14 +174,14 @@ Partial Public Class LineItemValidator
                     ' For TyC articles the units must be whole. Convert.ToInt32 rounds, so 2.5
                     ' becomes 2, the values differ and the error is set. Values outside the Int32
                     ' range throw OverflowException instead.
-                    If CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> 0 AndAlso CType(row, DsMovimientos.LineasFacturasRow).Articulo_TyC Then
-                        If CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> Convert.ToInt32(CType(row, DsMovimientos.LineasFacturasRow).UdsCoef) Then
+                    If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).UdsCoef <> 0 AndAlso CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).Articulo_TyC Then
+                        If CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).UdsCoef <> Convert.ToInt32(CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow).UdsCoef) Then
                             sErr = Traduc(5709)
                         End If
                         ' sErr may already hold an error from earlier in this call, and in that
                         ' case ComprobarNumCompra is skipped.
                         If sErr = "" Then
-                            ComprobarNumCompra(CType(row, DsMovimientos.LineasFacturasRow), Nothing)
+                            ComprobarNumCompra(CType(row, CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasRow), Nothing)
                         End If
                     End If
                 End If

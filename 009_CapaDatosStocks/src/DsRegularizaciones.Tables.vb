@@ -10,6 +10,8 @@ Partial Public Class DsRegularizaciones
     Private tableRegularizaciones_Sublineas As Regularizaciones_SublineasDataTable
     Private tableRegularizaciones_Sublineas_TyC As Regularizaciones_Sublineas_TyCDataTable
 
+    Private tableRegularizaciones_Cabecera As Regularizaciones_CabeceraDataTable
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -38,6 +40,13 @@ Partial Public Class DsRegularizaciones
     Public ReadOnly Property Regularizaciones_Sublineas_TyC() As Regularizaciones_Sublineas_TyCDataTable
         Get
             Return Me.tableRegularizaciones_Sublineas_TyC
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Regularizaciones_Cabecera() As Regularizaciones_CabeceraDataTable
+        Get
+            Return Me.tableRegularizaciones_Cabecera
         End Get
     End Property
 
@@ -71,6 +80,12 @@ Partial Public Class DsRegularizaciones
                 Me.tableRegularizaciones_Sublineas_TyC.InitVars
             End If
         End If
+        Me.tableRegularizaciones_Cabecera = CType(MyBase.Tables("Regularizaciones_Cabecera"),Regularizaciones_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableRegularizaciones_Cabecera) Is Nothing) Then
+                Me.tableRegularizaciones_Cabecera.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -85,6 +100,8 @@ Partial Public Class DsRegularizaciones
         MyBase.Tables.Add(Me.tableRegularizaciones_Sublineas)
         Me.tableRegularizaciones_Sublineas_TyC = New Regularizaciones_Sublineas_TyCDataTable()
         MyBase.Tables.Add(Me.tableRegularizaciones_Sublineas_TyC)
+        Me.tableRegularizaciones_Cabecera = New Regularizaciones_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableRegularizaciones_Cabecera)
     End Sub
 
     Public Delegate Sub Regularizaciones_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Regularizaciones_LineasRowChangeEvent)
@@ -92,6 +109,8 @@ Partial Public Class DsRegularizaciones
     Public Delegate Sub Regularizaciones_SublineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Regularizaciones_SublineasRowChangeEvent)
 
     Public Delegate Sub Regularizaciones_Sublineas_TyCRowChangeEventHandler(ByVal sender As Object, ByVal e As Regularizaciones_Sublineas_TyCRowChangeEvent)
+
+    Public Delegate Sub Regularizaciones_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Regularizaciones_CabeceraRowChangeEvent)
 
     Partial Public Class Regularizaciones_LineasDataTable
         Inherits Global.System.Data.TypedTableBase(Of Regularizaciones_LineasRow)
@@ -2044,4 +2063,164 @@ Partial Public Class DsRegularizaciones
         End Property
     End Class
 
+    Partial Public Class Regularizaciones_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Regularizaciones_CabeceraRow)
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Regularizaciones_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Regularizaciones_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),Regularizaciones_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event Regularizaciones_CabeceraRowChanging As Regularizaciones_CabeceraRowChangeEventHandler
+
+        Public Event Regularizaciones_CabeceraRowChanged As Regularizaciones_CabeceraRowChangeEventHandler
+
+        Public Event Regularizaciones_CabeceraRowDeleting As Regularizaciones_CabeceraRowChangeEventHandler
+
+        Public Event Regularizaciones_CabeceraRowDeleted As Regularizaciones_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddRegularizaciones_CabeceraRow(ByVal row As Regularizaciones_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddRegularizaciones_CabeceraRow(ByVal Fecha As Date) As Regularizaciones_CabeceraRow
+            Dim rowRegularizaciones_CabeceraRow As Regularizaciones_CabeceraRow = CType(Me.NewRow,Regularizaciones_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha}
+            rowRegularizaciones_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowRegularizaciones_CabeceraRow)
+            Return rowRegularizaciones_CabeceraRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Regularizaciones_CabeceraDataTable = CType(MyBase.Clone,Regularizaciones_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Regularizaciones_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha}, true))
+            Me.columnFecha.AllowDBNull = false
+        End Sub
+
+        Public Function NewRegularizaciones_CabeceraRow() As Regularizaciones_CabeceraRow
+            Return CType(Me.NewRow,Regularizaciones_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Regularizaciones_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Regularizaciones_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Regularizaciones_CabeceraRowChanged(Me, New Regularizaciones_CabeceraRowChangeEvent(CType(e.Row,Regularizaciones_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Regularizaciones_CabeceraRowChanging(Me, New Regularizaciones_CabeceraRowChangeEvent(CType(e.Row,Regularizaciones_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Regularizaciones_CabeceraRowDeleted(Me, New Regularizaciones_CabeceraRowChangeEvent(CType(e.Row,Regularizaciones_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Regularizaciones_CabeceraRowDeleting(Me, New Regularizaciones_CabeceraRowChangeEvent(CType(e.Row,Regularizaciones_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveRegularizaciones_CabeceraRow(ByVal row As Regularizaciones_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Regularizaciones_CabeceraRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableRegularizaciones_Cabecera As Regularizaciones_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableRegularizaciones_Cabecera = CType(Me.Table,Regularizaciones_CabeceraDataTable)
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableRegularizaciones_Cabecera.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'Regularizaciones_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableRegularizaciones_Cabecera.FechaColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class Regularizaciones_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Regularizaciones_CabeceraRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Regularizaciones_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Regularizaciones_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
 End Class
