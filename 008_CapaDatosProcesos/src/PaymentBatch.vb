@@ -5,6 +5,42 @@ Public Class PaymentBatch
     Private _tenders As List(Of Tender)
     Private _dsDocumentos As CapaDatos.DsDocumentos
     Private _idDocumento As Long
+    Private _empleados As List(Of Employee)
+
+    ''' <summary>
+    ''' One page of POS documents with the employees and tenders they name, and the number of
+    ''' documents in all pages.
+    ''' </summary>
+    Public Sub New(ByVal Documentos As CapaDatos.DsDocumentos, ByVal Empleados As List(Of Employee), ByVal FormasPago As List(Of Tender), ByVal TotalDocumentos As Long)
+        _dsDocumentos = Documentos
+        _empleados = Empleados
+        _tenders = FormasPago
+        _idDocumento = TotalDocumentos
+    End Sub
+
+    Public ReadOnly Property bdjp As List(Of Employee)
+        Get
+            Return _empleados
+        End Get
+    End Property
+
+    Public ReadOnly Property bdjq As List(Of Tender)
+        Get
+            Return _tenders
+        End Get
+    End Property
+
+    Public ReadOnly Property bdjr As CapaDatos.DsDocumentos
+        Get
+            Return _dsDocumentos
+        End Get
+    End Property
+
+    Public ReadOnly Property bdjs As Long
+        Get
+            Return _idDocumento
+        End Get
+    End Property
 
     ''' <summary>
     ''' Maps the listed codes to their negative counterparts. Any other code, including 0 or an

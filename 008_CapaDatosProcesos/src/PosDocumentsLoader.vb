@@ -20,6 +20,8 @@ Partial Public Class PosDocumentsLoader
         OneBack = -1
         Current = 0
         OneAhead = 1
+
+        ErrorRecuperarDatosTablas = OneBack
     End Enum
 
 
@@ -27,6 +29,21 @@ Partial Public Class PosDocumentsLoader
     Private ReadOnly _body As PaymentBatch
 
     Private ReadOnly _documentsType As List(Of EnumDocumentType)
+
+    ''' <summary>
+    ''' A loader that only reports Estado, with no documents.
+    ''' </summary>
+    Public Sub New(ByVal Estado As PosDocumentScope)
+        _header = Estado
+        _documentsType = New List(Of EnumDocumentType)
+    End Sub
+
+    Public Sub New(ByVal Documentos As DsDocumentos, ByVal Empleados As List(Of BrabeRo.WebLink_Comandos_InOut.Employee), ByVal FormasPago As List(Of BrabeRo.WebLink_Comandos_InOut.Tender),
+                   ByVal TotalDocumentos As Long, ByVal Tipos As List(Of EnumDocumentType))
+        _header = PosDocumentScope.Current
+        _body = New PaymentBatch(Documentos, Empleados, FormasPago, TotalDocumentos)
+        _documentsType = Tipos
+    End Sub
 
     ''' <summary>
     ''' Builds one POSDocument per header row with its VAT breakdown, payments, lines and nested

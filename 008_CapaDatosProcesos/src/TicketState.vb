@@ -12,6 +12,14 @@ Public Class TicketState
     Private _isClosed As Boolean
 
     ''' <summary>
+    ''' The ledger of the documents of one terminal session: the order screen and its settings.
+    ''' </summary>
+    Public Sub New(ByVal Pedido As OrderEntry, ByVal Terminal As PosTerminalConfig)
+        _order = Pedido
+        _terminal = Terminal
+    End Sub
+
+    ''' <summary>
     ''' Draft is 0, so an unset TicketPhase reads as Draft.
     ''' </summary>
     Public Enum TicketPhase
