@@ -10,6 +10,15 @@ Partial Public Class DeliveryNoteInvoicer2
     Private RegistrosBloqueados As List(Of LockRecord)
 
     ''' <summary>
+    ''' Keeps a message for the user and adds it to the message the run returns.
+    ''' </summary>
+    Private Sub AgregarMensaje(ByVal Mensaje As String)
+        If MensajesUsuario Is Nothing Then MensajesUsuario = New List(Of String)
+        MensajesUsuario.Add(Mensaje)
+        MensajeErrorDatos = If(MensajeErrorDatos = "", Mensaje, MensajeErrorDatos & vbCrLf & Mensaje)
+    End Sub
+
+    ''' <summary>
     ''' funcion que facturas todos los albaranes según serie 
     ''' </summary>
     ''' <param name="Serie">Serie del Albaran a facturar </param>
