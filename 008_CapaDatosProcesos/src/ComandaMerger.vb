@@ -43,21 +43,21 @@ Partial Public Class ComandaMerger
                 Else
                     Dim claveA As ComandaLines.ClaveLineaComanda
                     claveA = New ComandaLines.ClaveLineaComanda
-                    claveA.agor = CInt(menuA.Linea_Comanda)
-                    claveA.agos = CInt(menuA.Linea)
+                    claveA.IdComanda = CInt(menuA.Linea_Comanda)
+                    claveA.IdLinea = CInt(menuA.Linea)
                     clavesA.Add(claveA)
 
                     Dim claveB As ComandaLines.ClaveLineaComanda
                     claveB = New ComandaLines.ClaveLineaComanda
-                    claveB.agor = CInt(menuA.Linea_Comanda)
-                    claveB.agos = CInt(menuA.Linea)
+                    claveB.IdComanda = CInt(menuA.Linea_Comanda)
+                    claveB.IdLinea = CInt(menuA.Linea)
                     clavesB.Add(claveB)
                 End If
             ElseIf comentariosA.Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '{1}' AND Linea_Desglose = '{2}'", menuA.Linea_Comanda, 1, menuA.Linea)).Length > 0 Then
                 Dim claveComentario As ComandaLines.ClaveLineaComanda
                 claveComentario = New ComandaLines.ClaveLineaComanda
-                claveComentario.agor = CInt(menuA.Linea_Comanda)
-                claveComentario.agos = CInt(menuA.Linea)
+                claveComentario.IdComanda = CInt(menuA.Linea_Comanda)
+                claveComentario.IdLinea = CInt(menuA.Linea)
                 clavesA.Add(claveComentario)
             End If
         Next
@@ -65,8 +65,8 @@ Partial Public Class ComandaMerger
         For Each menuB As DsComandas.Comandas_MenusRow In menusAuxB
             Dim clave As ComandaLines.ClaveLineaComanda
             clave = New ComandaLines.ClaveLineaComanda
-            clave.agor = CInt(menuB.Linea_Comanda)
-            clave.agos = CInt(menuB.Linea)
+            clave.IdComanda = CInt(menuB.Linea_Comanda)
+            clave.IdLinea = CInt(menuB.Linea)
             ' B components that have a comment are added as well, skipping keys already recorded
             ' by the first loop.
             If Not clavesB.Contains(clave) AndAlso comentariosB.Select(String.Format("Linea_Comandas = '{0}' AND Tipo_Desglose = '{1}' AND Linea_Desglose = '{2}'", menuB.Linea_Comanda, 1, menuB.Linea)).Length > 0 Then
@@ -108,8 +108,8 @@ Partial Public Class ComandaMerger
         End If
 
         CType(comandaA.Lin(1), DsComandas.Comandas_LineasDataTable).AddComandas_LineasRow(lineaA)
-        ' B gets the new line only when its mhb is set, while A always gets it.
-        If comandaB.mhb IsNot Nothing Then CType(comandaB.Lin(1), DsComandas.Comandas_LineasDataTable).AddComandas_LineasRow(lineaB)
+        ' B gets the new line only when its Cabecera is set, while A always gets it.
+        If comandaB.Cabecera IsNot Nothing Then CType(comandaB.Lin(1), DsComandas.Comandas_LineasDataTable).AddComandas_LineasRow(lineaB)
 
         For Each componenteA As DsComandas.Comandas_MenusRow In componentesA
             Dim coincidente As DsComandas.Comandas_MenusRow = Nothing

@@ -10,6 +10,15 @@ Partial Public Class DeliveryNoteInvoicer2
     Private RegistrosBloqueados As List(Of LockRecord)
 
     ''' <summary>
+    ''' Keeps a message for the user and adds it to the message the run returns.
+    ''' </summary>
+    Private Sub AgregarMensaje(ByVal Mensaje As String)
+        If MensajesUsuario Is Nothing Then MensajesUsuario = New List(Of String)
+        MensajesUsuario.Add(Mensaje)
+        MensajeErrorDatos = If(MensajeErrorDatos = "", Mensaje, MensajeErrorDatos & vbCrLf & Mensaje)
+    End Sub
+
+    ''' <summary>
     ''' funcion que facturas todos los albaranes según serie 
     ''' </summary>
     ''' <param name="Serie">Serie del Albaran a facturar </param>
@@ -347,9 +356,9 @@ Partial Public Class DeliveryNoteInvoicer2
                                 ReDim Preserve vNumCopiasFra(vIndice)
                             End If
 
-                            vNumFra(vIndice) = vCFiscal.Cabecera.Num_Factura
-                            vSerieFac(vIndice) = vCFiscal.Cabecera.Serie
-                            vFechaFac(vIndice) = vCFiscal.Cabecera.Fecha_Factura
+                            vNumFra(vIndice) = vCFiscal.RegistroFactura.Num_Factura
+                            vSerieFac(vIndice) = vCFiscal.RegistroFactura.Serie
+                            vFechaFac(vIndice) = vCFiscal.RegistroFactura.Fecha_Factura
                             vNumCopiasFra(vIndice) = vNumCopias
 
                             vCFiscal.Confirmada = False
@@ -480,9 +489,9 @@ Partial Public Class DeliveryNoteInvoicer2
                                     ReDim Preserve vNumCopiasFra(vIndice)
                                 End If
 
-                                vNumFra(vIndice) = vCFiscal.Cabecera.Num_Factura
-                                vSerieFac(vIndice) = vCFiscal.Cabecera.Serie
-                                vFechaFac(vIndice) = vCFiscal.Cabecera.Fecha_Factura
+                                vNumFra(vIndice) = vCFiscal.RegistroFactura.Num_Factura
+                                vSerieFac(vIndice) = vCFiscal.RegistroFactura.Serie
+                                vFechaFac(vIndice) = vCFiscal.RegistroFactura.Fecha_Factura
                                 vNumCopiasFra(vIndice) = vNumCopias
 
                                 vCFiscal.Confirmada = False
@@ -588,9 +597,9 @@ Partial Public Class DeliveryNoteInvoicer2
                                 ReDim Preserve vNumCopiasFra(vIndice)
                             End If
 
-                            vNumFra(vIndice) = vCFiscal.Cabecera.Num_Factura
-                            vSerieFac(vIndice) = vCFiscal.Cabecera.Serie
-                            vFechaFac(vIndice) = vCFiscal.Cabecera.Fecha_Factura
+                            vNumFra(vIndice) = vCFiscal.RegistroFactura.Num_Factura
+                            vSerieFac(vIndice) = vCFiscal.RegistroFactura.Serie
+                            vFechaFac(vIndice) = vCFiscal.RegistroFactura.Fecha_Factura
                             vNumCopiasFra(vIndice) = vNumCopias
 
                             vCFiscal.Confirmada = False

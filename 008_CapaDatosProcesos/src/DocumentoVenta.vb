@@ -9,6 +9,40 @@ Partial Public Class DocumentoVenta
     Inherits zMantenimiento
     Implements IDocumentoFiscalNativo
 
+#Region "Declaraciones"
+    Public Cabecera As DsDocumentos.Documentos_CabeceraRow
+
+    ''' <summary>
+    ''' The order and the customer of the sale that CargarDesdeComandas copies into this document.
+    ''' </summary>
+    Public Comanda As Order2
+    Public DatosCliente As SalesDocumentBase
+
+    ''' <summary>
+    ''' Each flag links one line table: 1 lines, 2 menus, 3 fast food, 4 supplements, 5 treatments,
+    ''' 6 lots and serials, 7 packs, 8 payments. A table left out stays Nothing in Lin.
+    ''' </summary>
+    Public Sub New(ByVal ConLineas As Boolean, ByVal ConMenus As Boolean, ByVal ConFastfood As Boolean, ByVal ConSuplementos As Boolean,
+                   ByVal ConTratamientos As Boolean, ByVal ConLotesNSerie As Boolean, ByVal ConPacks As Boolean, ByVal ConPagos As Boolean)
+        MyBase.New(0)
+
+        Dim Ds As New DsDocumentos
+        EnlaceCabecera(Ds.Documentos_Cabecera)
+        If ConLineas Then EnlaceLineas(1, Ds.Documentos_Lineas)
+        If ConMenus Then EnlaceLineas(2, Ds.Documentos_Menus)
+        If ConFastfood Then EnlaceLineas(3, Ds.Documentos_Fastfood)
+        If ConSuplementos Then EnlaceLineas(4, Ds.Documentos_Suplementos)
+        If ConTratamientos Then EnlaceLineas(5, Ds.Documentos_Tratamientos)
+        If ConLotesNSerie Then EnlaceLineas(6, Ds.Documentos_LotesNSerie)
+        If ConPacks Then EnlaceLineas(7, Ds.Documentos_Packs)
+        If ConPagos Then EnlaceLineas(8, Ds.Documentos_Pagos)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Cabecera = DirectCast(dr, DsDocumentos.Documentos_CabeceraRow)
+    End Sub
+#End Region
+
 #Region "Asignasr los valores iniciales de la tabla"
     ''' <summary>
     ''' Gives every header field a defined value before use. Dates start at zSQL.FechaMinima,
@@ -132,7 +166,7 @@ Partial Public Class DocumentoVenta
         Cabecera.DevoluIVA_Id = ""
         Cabecera.DevoluIVA_Emitido = False
 
-        Cabecera.CadenaBalanzaRENVEREL = ""
+        Cabecera.CadenaBalanzaBDP = ""
         Cabecera.Inet_Ticket = 0
         Cabecera.Inet_Clave = ""
         Cabecera.Inet_Minutos = 0
@@ -1725,5 +1759,74 @@ Partial Public Class DocumentoVenta
 
         Return Datos
     End Function
+
+#Region "Consultas"
+    ''' <summary>
+    ''' The document number as it is printed and searched: the series followed by the number padded
+    ''' to 8 digits, so Serie "A" with Numero 42 gives "A00000042".
+    ''' </summary>
+    Public Shared Function NumeroDocumento(ByVal Serie As String, ByVal Numero As Decimal) As String
+        Return Serie & Numero.ToString("0").PadLeft(8, "0"c)
+    End Function
+
+    ''' <summary>
+    ''' Reads the document with that series and number, with all its tables. A missing document
+    ''' comes back empty (HayDatos False).
+    ''' </summary>
+    Public Shared Function gyg(ByVal Serie As String, ByVal Numero As Decimal) As DocumentoVenta
+        Dim Documento As New DocumentoVenta(True, True, True, True, True, True, True, True)
+        Documento.Leer(Serie, Numero)
+        Return Documento
+    End Function
+
+    ''' <summary>
+    ''' The total of the documents of type Tipo of a terminal's day, of shift Turno when it is
+    ''' above 0.
+    ''' </summary>
+    Public Shared Function ImportePorTipo(ByVal Tipo As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Turno As Decimal) As Decimal
+        Return ValorDelTurno("SUM(Total_Con_Propina)", Tipo, Fecha, Terminal, Turno)
+    End Function
+
+    ''' <summary>
+    ''' The first and last document numbers of those documents, 0 when there are none.
+    ''' </summary>
+    Public Shared Function NumeroInicial(ByVal Tipo As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Turno As Decimal) As Decimal
+        Return ValorDelTurno("MIN(Numero)", Tipo, Fecha, Terminal, Turno)
+    End Function
+
+    Public Shared Function NumeroFinal(ByVal Tipo As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Turno As Decimal) As Decimal
+        Return ValorDelTurno("MAX(Numero)", Tipo, Fecha, Terminal, Turno)
+    End Function
+
+    Private Shared Function ValorDelTurno(ByVal Expresion As String, ByVal Tipo As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Turno As Decimal) As Decimal
+        Dim Parametros As New List(Of SqlClient.SqlParameter) From {
+            New SqlClient.SqlParameter("@Tipo", Tipo),
+            New SqlClient.SqlParameter("@Fecha", Fecha.Date),
+            New SqlClient.SqlParameter("@Terminal", Terminal)}
+        Dim Sql As String = "SELECT " & Expresion & " FROM Documentos_Cabecera WHERE Tipo = @Tipo AND Fecha = @Fecha AND Terminal = @Terminal"
+        If Turno > 0 Then
+            Sql &= " AND Turno = @Turno"
+            Parametros.Add(New SqlClient.SqlParameter("@Turno", Turno))
+        End If
+
+        Dim Ta As New zTableAdapter
+        Dim Valor As Object = Ta.EjecutarEscalarConParametros(Sql, Parametros)
+        If Valor Is Nothing OrElse IsDBNull(Valor) Then Return 0
+        Return CDec(Valor)
+    End Function
+
+    ''' <summary>
+    ''' The payment rows of the documents whose header meets Condicion (a WHERE on
+    ''' Documentos_Cabecera).
+    ''' </summary>
+    Public Shared Function Obtener_Filas_FormasPago_Nuevo(ByVal Condicion As String) As DsInformesPuente.DtFormasPagoNuevoDataTable
+        Dim Tabla As New DsInformesPuente.DtFormasPagoNuevoDataTable
+        Dim Ta As New zTableAdapter
+        Ta.FillMasivo(Tabla, "Documentos_Pagos.*",
+                      "Documentos_Pagos INNER JOIN Documentos_Cabecera ON Documentos_Pagos.Serie = Documentos_Cabecera.Serie AND Documentos_Pagos.Numero = Documentos_Cabecera.Numero",
+                      Condicion, "Documentos_Pagos.Serie, Documentos_Pagos.Numero, Documentos_Pagos.Linea", True, True)
+        Return Tabla
+    End Function
+#End Region
 
 End Class

@@ -326,7 +326,7 @@ Partial Public Class OrderEntry
             .IsFiscal = False
             ' Email is requested only when the option is visible, an email configuration code
             ' above 0 exists and the customer IsPrinted.
-            .SendEmail = _configuration.Parametros.VisualizarOpcion_EnviosEmail AndAlso
+            .SendByEmail = _configuration.Parametros.VisualizarOpcion_EnviosEmail AndAlso
                 _configuration.Parametros.Codigo_Config_Email > 0 AndAlso
                 pMensajesAuxiliaresCruzado.IsPrinted
             .TipAmount = pImporteEntregado
@@ -946,7 +946,7 @@ Partial Public Class OrderEntry
                     If pSolicitudCliente IsNot Nothing Then
                         pSolicitudCliente.Invoke(False, pDatosClientePaso)
                     End If
-                    pMensajesAuxiliaresCruzado = LoyaltyAccountFactory.Crear(pDatosClientePaso)
+                    pMensajesAuxiliaresCruzado = LoyaltyAccountFactory.CreateCustomerDocument(pDatosClientePaso)
                 Case ModTiposTpv.TiposDocumento.FacturaAutomatica
                     pDatosClientePaso.Nombre = DatosVenta.ClienteDefecto.Nombre
                     pDatosClientePaso.NombreFiscalLargo = DatosVenta.ClienteDefecto.NombreFiscalLargo
@@ -957,7 +957,7 @@ Partial Public Class OrderEntry
                     pDatosClientePaso.TipoDocumento = DatosVenta.ClienteDefecto.TipoDocumento
                     pDatosClientePaso.PaisResidencia = DatosVenta.ClienteDefecto.PaisResidencia
                     pDatosClientePaso.NombreFiscalLargo = DatosVenta.ClienteDefecto.NombreFiscalLargo
-                    pMensajesAuxiliaresCruzado = LoyaltyAccountFactory.Crear(pDatosClientePaso)
+                    pMensajesAuxiliaresCruzado = LoyaltyAccountFactory.CreateCustomerDocument(pDatosClientePaso)
             End Select
         End If
 
@@ -1062,13 +1062,13 @@ Partial Public Class OrderEntry
                 If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
                     If SeriesChecker.SerieBloqueada(pComandaSerie.Item1, SeriesChecker.TipoDoc.Facturas) Then
                         MessageBoxError(Traducs.Traducs.Traduc(14522) &
-                                        String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.Albaran.Serie, MantenimientoAlbaran.Albaran.Num_Albaran), False, False)
+                                        String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.CabeceraActual.Serie, MantenimientoAlbaran.CabeceraActual.Num_Albaran), False, False)
                         eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
                     Else
                         Dim pErrorFactura As String = MantenimientoAlbaran.Facturar(_sessionDate, pFacturaNativa, TerminalNumber, pImporteFactura)
                         If pErrorFactura <> "" Then
                             MessageBoxError(Traducs.Traducs.Traduc(9905) & vbCrLf & pErrorFactura & vbCrLf &
-                                            String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.Albaran.Serie, MantenimientoAlbaran.Albaran.Num_Albaran), False, False)
+                                            String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.CabeceraActual.Serie, MantenimientoAlbaran.CabeceraActual.Num_Albaran), False, False)
                             eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
                         End If
                     End If
@@ -1211,17 +1211,17 @@ Partial Public Class OrderEntry
                 pDoc.Item2.Cabecera.Saldo_Tarjeta = CardPaymentService.ConsultarSaldo(CardPaymentService.CardTransactionState.Activa, pDoc.Item2.Cabecera.Codigo_Cliente)
             End If
 
-            pDoc.Item2.Cabecera.CadenaBalanzaRENVEREL = ""
+            pDoc.Item2.Cabecera.CadenaBalanzaBDP = ""
             If EsBalanzaEmisora Then
                 If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes OrElse eTipoDocumento = ModTiposTpv.TiposDocumento.Ticket Then
                     ' Built as the prefix, then the number padded to 6, then the terminal padded
                     ' to 6, then "0". Example: prefix 2, number 123, terminal 4 gives
                     ' "20001230000040".
-                    pDoc.Item2.Cabecera.CadenaBalanzaRENVEREL = _scaleBarcodeSender.Prefijo.ToString() &
+                    pDoc.Item2.Cabecera.CadenaBalanzaBDP = _scaleBarcodeSender.Prefijo.ToString() &
                         pDoc.Item2.Cabecera.Numero.ToString().PadLeft(6, "0"c) &
                         pDoc.Item2.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
                     If _scaleBarcodeSender.Enviar(pDoc.Item2) Then
-                        pDoc.Item2.Cabecera.CadenaBalanzaRENVEREL = _scaleBarcodeSender.Prefijo.ToString() &
+                        pDoc.Item2.Cabecera.CadenaBalanzaBDP = _scaleBarcodeSender.Prefijo.ToString() &
                             pDoc.Item2.Cabecera.Numero.ToString().PadLeft(6, "0"c) &
                             pDoc.Item2.Cabecera.Terminal.ToString().PadLeft(6, "0"c) & "0"
                     End If
@@ -1327,13 +1327,13 @@ Partial Public Class OrderEntry
                 End If
                 ' The email flag moves to the invoice and is cleared on the delivery-note header,
                 ' so the per-document email below is not sent for the delivery note.
-                pCabeceraFactura.SendEmail = pVariablesAuxiliaresCalendar.SendEmail
-                pVariablesAuxiliaresCalendar.SendEmail = False
+                pCabeceraFactura.SendByEmail = pVariablesAuxiliaresCalendar.SendByEmail
+                pVariablesAuxiliaresCalendar.SendByEmail = False
                 pMensajeFactura = ""
                 pEsAviso = True
                 pFacturador.Facturar(pPagosFactura, pDocVenta.Item2.Cabecera.Terminal, Date.Today, _sessionDate, pMensajeFactura, True, pCabeceras,
                                      pNumeroFactura, pEsAviso, pDocVenta.Item2.Cabecera.IVA_Incluido, pCabeceraFactura.TipAmount,
-                                     pCabeceraFactura.ChangeAmount, pCabeceraFactura.SendEmail)
+                                     pCabeceraFactura.ChangeAmount, pCabeceraFactura.SendByEmail)
                 If pMensajeFactura <> "" Then
                     ' pEsAviso set by Facturar picks the prefix: a warning with the invoice
                     ' number, or an error with the delivery-note number.
@@ -1388,14 +1388,14 @@ Partial Public Class OrderEntry
             ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
                 Dim pAvisoAlbaran As DocumentNumberedHandler = _saleLineAdded
                 If pAvisoAlbaran IsNot Nothing Then
-                    pAvisoAlbaran.Invoke(MantenimientoAlbaran.Albaran.Serie, CInt(MantenimientoAlbaran.Albaran.Num_Albaran), pDocVenta.Item2.Cabecera.Total_Con_Propina)
+                    pAvisoAlbaran.Invoke(MantenimientoAlbaran.CabeceraActual.Serie, CInt(MantenimientoAlbaran.CabeceraActual.Num_Albaran), pDocVenta.Item2.Cabecera.Total_Con_Propina)
                 End If
             Else
                 ' Reached only for native invoices that did not fail, because failures were
                 ' downgraded to delivery notes.
                 Dim pAvisoFactura As DocumentNumberedHandler = _saleLineAdded
                 If pAvisoFactura IsNot Nothing Then
-                    pAvisoFactura.Invoke(pFacturaNativa.Cabecera.Serie, CInt(pFacturaNativa.Cabecera.Num_Factura), pDocVenta.Item2.Cabecera.Total_Con_Propina)
+                    pAvisoFactura.Invoke(pFacturaNativa.RegistroFactura.Serie, CInt(pFacturaNativa.RegistroFactura.Num_Factura), pDocVenta.Item2.Cabecera.Total_Con_Propina)
                 End If
             End If
 
@@ -1434,7 +1434,7 @@ Partial Public Class OrderEntry
                     End If
                 End If
                 ' Email is sent only when there is a single document.
-                If pVariablesAuxiliaresCalendar.SendEmail AndAlso pDocumentos.Count = 1 Then
+                If pVariablesAuxiliaresCalendar.SendByEmail AndAlso pDocumentos.Count = 1 Then
                     ImprimirDocumento(pDocVenta.Item2, pImpresion, pImporteImpresion, True, False, False, False, True)
                 End If
             Else
@@ -1444,7 +1444,7 @@ Partial Public Class OrderEntry
                     Dim pNumFacturaImpresion As Integer = MantenimientoAlbaran.ObtenerNumeroFactura()
                     ImprimirFactura(pFacturaNativa, pNumFacturaImpresion)
                 End If
-                If pVariablesAuxiliaresCalendar.SendEmail AndAlso pFacturaNativa IsNot Nothing Then
+                If pVariablesAuxiliaresCalendar.SendByEmail AndAlso pFacturaNativa IsNot Nothing Then
                     EnviarFacturaEmail(pFacturaNativa)
                 End If
             End If
@@ -1535,10 +1535,10 @@ Partial Public Class OrderEntry
                     End If
                 Else
                     If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
-                        pTotalVenta = MantenimientoAlbaran.Albaran.Total_Albaran
+                        pTotalVenta = MantenimientoAlbaran.CabeceraActual.Total_Albaran
                     End If
                     If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
-                        pTotalVenta = pFacturaNativa.Cabecera.Total_Factura
+                        pTotalVenta = pFacturaNativa.RegistroFactura.Total_Factura
                     End If
                     pEntregado = pDistribuidorPagos.ImporteEntregado
                     pCambio = pDistribuidorPagos.DueAmount
@@ -1593,9 +1593,9 @@ Partial Public Class OrderEntry
                 pNumDocumento = pDocVenta.Item2.Cabecera.Numero
             Else
                 If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
-                    pNumeroDocumentoFinal = "AL " & MantenimientoAlbaran.Albaran.Serie & "-" & MantenimientoAlbaran.Albaran.Num_Albaran.ToString()
+                    pNumeroDocumentoFinal = "AL " & MantenimientoAlbaran.CabeceraActual.Serie & "-" & MantenimientoAlbaran.CabeceraActual.Num_Albaran.ToString()
                 Else
-                    pNumeroDocumentoFinal = "FR " & pFacturaNativa.Cabecera.Serie & "-" & pFacturaNativa.Cabecera.Num_Factura.ToString()
+                    pNumeroDocumentoFinal = "FR " & pFacturaNativa.RegistroFactura.Serie & "-" & pFacturaNativa.RegistroFactura.Num_Factura.ToString()
                 End If
                 pSerieDocumento = ""
                 pNumDocumento = 0

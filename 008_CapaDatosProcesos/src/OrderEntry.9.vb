@@ -374,7 +374,7 @@ Partial Public Class OrderEntry
                 Return
             End If
             ' When ComandaFacturada_Weblink is set, no line can be cancelled.
-            If CurrentOrder.mhb.ComandaFacturada_Weblink Then
+            If CurrentOrder.Cabecera.ComandaFacturada_Weblink Then
                 MessageBoxError(Traducs.Traducs.Traduc(23155), False, False)
                 Return
             End If
@@ -400,7 +400,7 @@ Partial Public Class OrderEntry
                     Next
                 Next
                 Copia.moi()
-                If Copia.bcfb > Copia.mhb.Total_Con_Propina Then
+                If Copia.bcfb > Copia.Cabecera.Total_Con_Propina Then
                     Mensaje = Traducs.Traducs.Traduc(22457)
                     ' Text 22458 is used for one line. 22459 is appended in both cases.
                     If UnaLinea Then

@@ -263,67 +263,67 @@ Partial Public Class SalesReports3
             If oCierre.Leer(dTerminal, dFecha) Then
 
                 'Ventas Contado
-                dNumAperturas(1) = DocumentoVenta.gze(1D, dFecha, dTerminal, iTurno)
-                iPersonas(1) = Convert.ToInt32(DocumentoVenta.gzf(1D, dFecha, dTerminal, iTurno))
-                iPersonas(2) = Convert.ToInt32(DocumentoVenta.gzg(1D, dFecha, dTerminal, iTurno))
+                dNumAperturas(1) = DocumentoVenta.ImportePorTipo(1D, dFecha, dTerminal, iTurno)
+                iPersonas(1) = Convert.ToInt32(DocumentoVenta.NumeroInicial(1D, dFecha, dTerminal, iTurno))
+                iPersonas(2) = Convert.ToInt32(DocumentoVenta.NumeroFinal(1D, dFecha, dTerminal, iTurno))
                 'Crédito
-                dNumAperturas(4) = DocumentoVenta.gze(6D, dFecha, dTerminal, iTurno)
-                iPersonas(3) = Convert.ToInt32(DocumentoVenta.gzf(6D, dFecha, dTerminal, iTurno))
-                iPersonas(4) = Convert.ToInt32(DocumentoVenta.gzg(6D, dFecha, dTerminal, iTurno))
+                dNumAperturas(4) = DocumentoVenta.ImportePorTipo(6D, dFecha, dTerminal, iTurno)
+                iPersonas(3) = Convert.ToInt32(DocumentoVenta.NumeroInicial(6D, dFecha, dTerminal, iTurno))
+                iPersonas(4) = Convert.ToInt32(DocumentoVenta.NumeroFinal(6D, dFecha, dTerminal, iTurno))
                 'A Cuenta
-                dNumAperturas(7) = DocumentoVenta.gze(2D, dFecha, dTerminal, iTurno)
-                iPersonas(5) = Convert.ToInt32(DocumentoVenta.gzf(2D, dFecha, dTerminal, iTurno))
-                iPersonas(6) = Convert.ToInt32(DocumentoVenta.gzg(2D, dFecha, dTerminal, iTurno))
+                dNumAperturas(7) = DocumentoVenta.ImportePorTipo(2D, dFecha, dTerminal, iTurno)
+                iPersonas(5) = Convert.ToInt32(DocumentoVenta.NumeroInicial(2D, dFecha, dTerminal, iTurno))
+                iPersonas(6) = Convert.ToInt32(DocumentoVenta.NumeroFinal(2D, dFecha, dTerminal, iTurno))
                 'Bonos
-                dNumAperturas(19) = DocumentoVenta.gze(5D, dFecha, dTerminal, iTurno)
-                iPersonas(7) = Convert.ToInt32(DocumentoVenta.gzf(5D, dFecha, dTerminal, iTurno))
-                iPersonas(8) = Convert.ToInt32(DocumentoVenta.gzg(5D, dFecha, dTerminal, iTurno))
+                dNumAperturas(19) = DocumentoVenta.ImportePorTipo(5D, dFecha, dTerminal, iTurno)
+                iPersonas(7) = Convert.ToInt32(DocumentoVenta.NumeroInicial(5D, dFecha, dTerminal, iTurno))
+                iPersonas(8) = Convert.ToInt32(DocumentoVenta.NumeroFinal(5D, dFecha, dTerminal, iTurno))
 
                 ' The two branches fill different slots. In the second one slot 12 holds the count
                 ' (Recuento) instead of cheques, slots 13 and 20 stay 0, and slot 11 is filled
                 ' only when abod is true.
                 If AppConfiguration.abnz() Then
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.ContadoVoucher}, True, 0D, dNumAperturas(10))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Tarjeta}, True, 0D, dNumAperturas(11))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Descuadre}, True, 0D, dNumAperturas(18))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Cheque}, True, 0D, dNumAperturas(12))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.RemesaA_cuenta}, True, 0D, dNumAperturas(13))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Credito}, True, 0D, dNumAperturas(20))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.ContadoVoucher}, True, 0D, dNumAperturas(10))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Tarjeta}, True, 0D, dNumAperturas(11))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Descuadre}, True, 0D, dNumAperturas(18))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Cheque}, True, 0D, dNumAperturas(12))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.RemesaA_cuenta}, True, 0D, dNumAperturas(13))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Credito}, True, 0D, dNumAperturas(20))
                 Else
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.ContadoVoucher}, True, 0D, dNumAperturas(10))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.ContadoVoucher}, True, 0D, dNumAperturas(10))
                     If AppConfiguration.abod() Then
-                        oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Tarjeta}, True, 0D, dNumAperturas(11))
+                        oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Tarjeta}, True, 0D, dNumAperturas(11))
                     End If
                     'RECUENTO
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Recuento}, True, 0D, dNumAperturas(12))
-                    oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Descuadre}, True, 0D, dNumAperturas(18))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Recuento}, True, 0D, dNumAperturas(12))
+                    oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Descuadre}, True, 0D, dNumAperturas(18))
                 End If
 
-                oCierre.yrz(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.Tarjeta, CashClosing.CashConcept.RemesaA_cuenta, CashClosing.CashConcept.Descuadre, CashClosing.CashConcept.ContadoVoucher, CashClosing.CashConcept.Cheque, CashClosing.CashConcept.Credito}, False, 0D, dNumAperturas(14))
+                oCierre.SumarFormasPago(iTurno, New CashClosing.CashConcept() {CashClosing.CashConcept.Contado, CashClosing.CashConcept.Tarjeta, CashClosing.CashConcept.RemesaA_cuenta, CashClosing.CashConcept.Descuadre, CashClosing.CashConcept.ContadoVoucher, CashClosing.CashConcept.Cheque, CashClosing.CashConcept.Credito}, False, 0D, dNumAperturas(14))
 
                 ' Slot 15 collects the results of the calls with 1D. Each later part goes through
                 ' dParcial and is added on.
-                oCierre.yry(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 1D, dNumAperturas(15))
-                oCierre.yry(iTurno, CashClosing.CashConcept.EntradaCaja, CashClosing.CashConcept.EntradaBanco, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 1D, dNumAperturas(15))
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.EntradaCaja, CashClosing.CashConcept.EntradaBanco, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.EntradaVarios, CashClosing.CashConcept.EntradaVarios, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.EntradaVarios, CashClosing.CashConcept.EntradaVarios, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.ComandaBar, CashClosing.CashConcept.ComandaBar, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.ComandaBar, CashClosing.CashConcept.ComandaBar, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.ComandaRestaurante, CashClosing.CashConcept.ComandaRestaurante, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.ComandaRestaurante, CashClosing.CashConcept.ComandaRestaurante, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.Bono, CashClosing.CashConcept.Bono, True, 1D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.Bono, CashClosing.CashConcept.Bono, True, 1D, dParcial)
                 dNumAperturas(15) += dParcial
 
-                oCierre.yry(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 2D, dNumAperturas(16))
-                oCierre.yry(iTurno, CashClosing.CashConcept.SalidaCaja, CashClosing.CashConcept.SalidaBanco, True, 2D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.FormaPagoInicial, CashClosing.CashConcept.FormaPagoFinal, True, 2D, dNumAperturas(16))
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.SalidaCaja, CashClosing.CashConcept.SalidaBanco, True, 2D, dParcial)
                 dNumAperturas(16) += dParcial
                 dParcial = 0D
-                oCierre.yry(iTurno, CashClosing.CashConcept.Tesoreria, CashClosing.CashConcept.Tesoreria, True, 2D, dParcial)
+                oCierre.SumarRangoFormasPago(iTurno, CashClosing.CashConcept.Tesoreria, CashClosing.CashConcept.Tesoreria, True, 2D, dParcial)
                 dNumAperturas(16) += dParcial
                 ' The outflow total in slot 16 is negated so it is stored as a negative amount.
                 dNumAperturas(16) = dNumAperturas(16) * -1D

@@ -28,48 +28,48 @@ Partial Public Class SalesReports3
             ' If the closing cannot be read, no table is filled or bound.
             If Caja.Leer(TermSel, fechaSel) Then
                 'TRANSACCIONES
-                prmRst(1) = DocumentoVenta.Turno_Transacciones(CInt(1), fechaSel, TermSel, TurnoSel)
-                prmRstInt(1) = Convert.ToInt32(DocumentoVenta.Turno_DesdeNum(CInt(1), fechaSel, TermSel, TurnoSel))
-                prmRstInt(2) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(1), fechaSel, TermSel, TurnoSel))
-                prmRst(4) = DocumentoVenta.Turno_Transacciones(CInt(6), fechaSel, TermSel, TurnoSel)
-                prmRstInt(3) = Convert.ToInt32(DocumentoVenta.Turno_DesdeNum(CInt(6), fechaSel, TermSel, TurnoSel))
-                prmRstInt(4) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(6), fechaSel, TermSel, TurnoSel))
-                prmRst(7) = DocumentoVenta.Turno_Transacciones(CInt(2), fechaSel, TermSel, TurnoSel)
-                prmRstInt(5) = Convert.ToInt32(DocumentoVenta.Turno_DesdeNum(CInt(2), fechaSel, TermSel, TurnoSel))
-                prmRstInt(6) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(2), fechaSel, TermSel, TurnoSel))
-                prmRst(19) = DocumentoVenta.Turno_Transacciones(CInt(5), fechaSel, TermSel, TurnoSel)
-                prmRstInt(7) = Convert.ToInt32(DocumentoVenta.Turno_DesdeNum(CInt(5), fechaSel, TermSel, TurnoSel))
-                prmRstInt(8) = Convert.ToInt32(DocumentoVenta.Turno_HastaNum(CInt(5), fechaSel, TermSel, TurnoSel))
+                prmRst(1) = DocumentoVenta.ImportePorTipo(CInt(1), fechaSel, TermSel, TurnoSel)
+                prmRstInt(1) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(1), fechaSel, TermSel, TurnoSel))
+                prmRstInt(2) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(1), fechaSel, TermSel, TurnoSel))
+                prmRst(4) = DocumentoVenta.ImportePorTipo(CInt(6), fechaSel, TermSel, TurnoSel)
+                prmRstInt(3) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(6), fechaSel, TermSel, TurnoSel))
+                prmRstInt(4) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(6), fechaSel, TermSel, TurnoSel))
+                prmRst(7) = DocumentoVenta.ImportePorTipo(CInt(2), fechaSel, TermSel, TurnoSel)
+                prmRstInt(5) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(2), fechaSel, TermSel, TurnoSel))
+                prmRstInt(6) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(2), fechaSel, TermSel, TurnoSel))
+                prmRst(19) = DocumentoVenta.ImportePorTipo(CInt(5), fechaSel, TermSel, TurnoSel)
+                prmRstInt(7) = Convert.ToInt32(DocumentoVenta.NumeroInicial(CInt(5), fechaSel, TermSel, TurnoSel))
+                prmRstInt(8) = Convert.ToInt32(DocumentoVenta.NumeroFinal(CInt(5), fechaSel, TermSel, TurnoSel))
 
                 If AppConfiguration.ArqueoDetallado() Then
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.TEF}, True, 0, prmRst(11))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.DEU}, True, 0, prmRst(18))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.PRE}, True, 0, prmRst(12))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.CHE}, True, 0, prmRst(13))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.DEP}, True, 0, prmRst(20))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.TEF}, True, 0, prmRst(11))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.DEU}, True, 0, prmRst(18))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.PRE}, True, 0, prmRst(12))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.CHE}, True, 0, prmRst(13))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.DEP}, True, 0, prmRst(20))
                 Else
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.EFC, CashClosing.CashConcept.EFD}, True, 0, prmRst(10))
                     If AppConfiguration.ArqueoConTarjeta() Then
-                        Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.TEF}, True, 0, prmRst(11))
+                        Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.TEF}, True, 0, prmRst(11))
                     End If
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.Vale}, True, 0, prmRst(12))
-                    Caja.LeerLineaArqueo(TurnoSel, {CashClosing.CashConcept.DEU}, True, 0, prmRst(18))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.Vale}, True, 0, prmRst(12))
+                    Caja.SumarFormasPago(TurnoSel, {CashClosing.CashConcept.DEU}, True, 0, prmRst(18))
                 End If
                 tipoTra = {CashClosing.CashConcept.EFC, CashClosing.CashConcept.TEF, CashClosing.CashConcept.CHE, CashClosing.CashConcept.DEU, CashClosing.CashConcept.EFD, CashClosing.CashConcept.PRE, CashClosing.CashConcept.DEP}
-                Caja.LeerLineaArqueo(TurnoSel, tipoTra, False, 0, prmRst(14))
+                Caja.SumarFormasPago(TurnoSel, tipoTra, False, 0, prmRst(14))
 
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 1, prmRst(15))
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.IngDepeRedondeo1, CashClosing.CashConcept.IngDepeRedondeo2, True, 1, imp)
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 1, prmRst(15))
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.IngDepeRedondeo1, CashClosing.CashConcept.IngDepeRedondeo2, True, 1, imp)
                 prmRst(15) += imp
                 imp = 0
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.ImpresoraTickets, CashClosing.CashConcept.ImpresoraTickets, True, 1, imp)
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.ImpresoraTickets, CashClosing.CashConcept.ImpresoraTickets, True, 1, imp)
                 prmRst(15) += imp
                 imp = 0
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.CambioMoneda, CashClosing.CashConcept.CambioMoneda, True, 1, imp)
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.CambioMoneda, CashClosing.CashConcept.CambioMoneda, True, 1, imp)
                 prmRst(15) += imp
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 2, prmRst(16))
-                Caja.LeerLineaMovCaja(TurnoSel, CashClosing.CashConcept.RetDepeRedondeo1, CashClosing.CashConcept.RetDepeRedondeo2, True, 2, imp)
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.PrimerMovimiento, CashClosing.CashConcept.UltimoMovimiento, True, 2, prmRst(16))
+                Caja.SumarRangoFormasPago(TurnoSel, CashClosing.CashConcept.RetDepeRedondeo1, CashClosing.CashConcept.RetDepeRedondeo2, True, 2, imp)
                 prmRst(16) += imp
                 ' The sign is flipped only after the rounding withdrawals are added, so both
                 ' amounts are negated together.
