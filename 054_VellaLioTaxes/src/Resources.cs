@@ -131,4 +131,11 @@ public static class Resources
     public static string Country_OTROS => "Otros países";
     public static string Error_RegistrosNumeroNecesarios => "el número de respuestas no coincide con el de registros enviados";
     public static string Error_RegistroNoCorrespondeRespuesta => "la respuesta no corresponde al registro enviado";
+    // Texts of TicketBaiFirma's messages (TicketBAI/TicketBaiFirma.cs).
+    public static string Excepcion_firmando => "TICKETBAI_EXCEPCION_FIRMANDO";
+    public static string Error => "TICKETBAI_DOCUMENT_EMPTY_OR_INVALID";
+    public static string Mensaje_vacio => "Documento vacío o inválido";
+    public static string Error_Firmando => "TICKETBAI_ERROR_FIRMANDO";
+    public static string Certificado_no_valido => "Certificado no válido";
+    public static string Error_al_firmar => "Error al firmar: ";
 }

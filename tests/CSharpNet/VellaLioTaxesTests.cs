@@ -13,7 +13,7 @@ namespace Backend.Tests.Net
 {
     public class VellaLioTaxesTests
     {
-        const string NIF = "12345678Z";
+        internal const string NIF = "12345678Z";
 
         // A signing certificate of the kind the tax model accepts for a person (policy OID, NIE attribute).
         internal static X509Certificate2 Certificate()
@@ -31,7 +31,7 @@ namespace Backend.Tests.Net
             return req.CreateSelfSigned(DateTimeOffset.Now.AddDays(-1), DateTimeOffset.Now.AddYears(1));
         }
 
-        static TaxSystemManager Manager(X509Certificate2 cert, string systemId = "01")
+        internal static TaxSystemManager Manager(X509Certificate2 cert, string systemId = "01", TaxRegionID region = TaxRegionID.AEAT_PENINSULA_BALEARES)
         {
             var software = new SoftwareInfo
             {
@@ -44,7 +44,7 @@ namespace Backend.Tests.Net
             var tsm = new TaxSystemManager(TimeProvider.System, software, "OWNER", "INST1", null);
             var added = tsm.AddSeller(new SellerInfo
             {
-                TaxRegionID = TaxRegionID.AEAT_PENINSULA_BALEARES,
+                TaxRegionID = region,
                 SellerNIF = NIF,
                 Name = "EMISOR DE PRUEBAS",
                 Type = InvoiceIssuerType.LegalEntity,
@@ -59,7 +59,7 @@ namespace Backend.Tests.Net
             return tsm;
         }
 
-        static FiscalDocument Invoice(TaxSystemManager tsm, int number, decimal price)
+        internal static FiscalDocument Invoice(TaxSystemManager tsm, int number, decimal price)
         {
             var fd = tsm.FiscalDocumentFactory(NIF, FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada, "T", number, DateTimeOffset.Now);
             Assert.True(fd.IsOK);
@@ -75,7 +75,7 @@ namespace Backend.Tests.Net
             return fd.Value;
         }
 
-        static string Errors(Result r) => string.Join("; ", r.Messages.Select(m => m.Id + " " + m.Description));
+        internal static string Errors(Result r) => string.Join("; ", r.Messages.Select(m => m.Id + " " + m.Description));
 
         // 054: a record is built from an invoice, chained to the one before (its hash) and serialised through
         // the schema's own classes.

@@ -1,9 +1,7 @@
 using VellaLio.Infrastructure;
 
 using VellaLio.Taxes.Shared;
-#if TICKETBAI // the TicketBAI engines stay out of the build until their schema types are had (see README)
 using VellaLio.Taxes.TicketBAI.v1_2_2;
-#endif
 using VellaLio.Taxes.Schemas.VeriFactu;
 
 namespace VellaLio.Taxes.TaxSystem;
@@ -14,11 +12,11 @@ public static class TaxEngineFactory {
         => versionID switch
         {
             FiscalControlVersionID.NONE => new TaxEngineNeutro(FiscalControlVersion_Set.NOCONTROL_1_0, timeProvider),
-#if TICKETBAI
             FiscalControlVersionID.TBAI_ARABA_1_2_2 => new TicketBaiTaxEngineGipuzkoaAraba_1_2_2(FiscalControlVersion_Set.TBAI_ARABA_1_2_2, timeProvider),
+#if TICKETBAI // the Bizkaia engine stays out of the build until its LROE types are had (see README)
             FiscalControlVersionID.TBAI_BIZKAIA_1_2_2 => new TicketBaiTaxEngineBizkaia_1_2_2(FiscalControlVersion_Set.TBAI_BIZKAIA_1_2_2, timeProvider, serialization),
-            FiscalControlVersionID.TBAI_GIPUZKOA_1_2_2 => new TicketBaiTaxEngineGipuzkoaAraba_1_2_2(FiscalControlVersion_Set.TBAI_GIPUZKOA_1_2_2, timeProvider),
 #endif
+            FiscalControlVersionID.TBAI_GIPUZKOA_1_2_2 => new TicketBaiTaxEngineGipuzkoaAraba_1_2_2(FiscalControlVersion_Set.TBAI_GIPUZKOA_1_2_2, timeProvider),
             FiscalControlVersionID.VERIFACTU_1_0 => new VeriFactuTaxEngine_1_0_1(FiscalControlVersion_Set.VERIFACTU_1_0, timeProvider),
             _ => null,
         };

@@ -29,19 +29,19 @@ public static class TicketBaiExtensiones
         IEnumerable<TaxBreakdownItem> result;
         switch (tipoOperacion)
         {
-            case TipoOperacionIvaID.InversionSujetoPasivo:
-                result = listaInicial.Where(c => c.TaxModeID == ModoOperacionIvaID.SujetoInversionSujetoPasivo);
+            case TipoOperacionIvaID.SujetaNoExentaInversionSujetoPasivo:
+                result = listaInicial.Where(c => c.TaxModeID == ModoOperacionIvaID.T50_NoExentaConInversionSujetoPasivo);
                 break;
-            case TipoOperacionIvaID.Prestaciones: 
-                result = listaInicial.Where(c => c.TaxModeID == ModoOperacionIvaID.Normal) ; break;
+            case TipoOperacionIvaID.SujetaNoExenta: 
+                result = listaInicial.Where(c => c.TaxModeID == ModoOperacionIvaID.T00_NoExentaSinInversionSujetoPasivo) ; break;
             default: return new List<TaxBreakdownItem>();
         }
 
 
         if (!operacionEnRecargoDeEquivalenciaORegimenSimplificado)
-            result = result.Where(c => c.TaxRegime != RegimenIvaID.GeneralRecargoEquivalencia && c.TaxRegime != RegimenIvaID.SimplificadoRecargoEquivalencia);
+            result = result.Where(c => c.TaxRegime != RegimenIvaID.T51_OperacionesEnRecargoDeEquivalencia && c.TaxRegime != RegimenIvaID.T52_OperacionesEnRegimenSimplificado);
         else
-            result = result.Where(c => c.TaxRegime == RegimenIvaID.GeneralRecargoEquivalencia || c.TaxRegime == RegimenIvaID.SimplificadoRecargoEquivalencia);
+            result = result.Where(c => c.TaxRegime == RegimenIvaID.T51_OperacionesEnRecargoDeEquivalencia || c.TaxRegime == RegimenIvaID.T52_OperacionesEnRegimenSimplificado);
 
         result = result.Where(c => c.HasTaxBaseInfo(psa));
 

@@ -34,15 +34,15 @@ namespace VellaLio.Taxes.TicketBAI
 
         private static Result Check_OPERACION_EN_RECARGO_NOk(FiscalDocument c, InvoicingInfo n)
         {
-            if (c.ReadOnlyBreakdown.Any(c => c.TaxModeID == ModoOperacionIvaID.OPERACIONES_EN_RE)) //Si es igual a 50, estamos hablando de operaciones de recargo de equivalencia
+            if (c.ReadOnlyBreakdown.Any(c => c.TaxModeID == ModoOperacionIvaID.T50_NoExentaConInversionSujetoPasivo)) //Si es igual a 50, estamos hablando de operaciones de recargo de equivalencia
             {
                 return n.FiscalDocumentTypeID switch
                 {
-                    FiscalDocumentTypeID.Factura => Result.OK_static,
-                    FiscalDocumentTypeID.FacturaRectificativa => Result.OK_static,
+                    FiscalDocumentTypeID.FacturaCompleta => Result.OK_static,
+                    FiscalDocumentTypeID.FacturaRectif => Result.OK_static,
                     FiscalDocumentTypeID.FacturaRectificativaSimplificada => Result.OK_static,
-                    FiscalDocumentTypeID.FacturaSimplificada => Result.OK_static,
-                    FiscalDocumentTypeID.FacturaSimplificadaRectificativa => Result.OK_static,
+                    FiscalDocumentTypeID.FacturaSimplificadaNoIdentificada => Result.OK_static,
+                    FiscalDocumentTypeID.FacturaRectifDeFraSimplif => Result.OK_static,
                     FiscalDocumentTypeID.FacturaSimplificadaSustitutiva => Result.OK_static,
                     FiscalDocumentTypeID.FacturaSustitutiva => Result.OK_static,
                     _ => Resources.Error_CalificacionOperacionS2.ToResult()
@@ -88,8 +88,8 @@ namespace VellaLio.Taxes.TicketBAI
 
         private static Result Check_CLAVE_REGIMEN_01_GENERAL(TaxBreakdownItem c)
         {
-            if (c.TaxRegime == RegimenIvaID.RegimenGeneral)
-                if (c.TaxModeID == ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_21 || c.TaxModeID == ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_22)
+            if (c.TaxRegime == RegimenIvaID.T01_RegimenGeneral)
+                if (c.TaxModeID == ModoOperacionIvaID.T02_ExentaPorArt21 || c.TaxModeID == ModoOperacionIvaID.T03_ExentaPorArt22)
                     return Resources.Error_EnRegimenGeneralNoE2niE3.ToResult();
 
             return Result.OK_static;
@@ -97,8 +97,8 @@ namespace VellaLio.Taxes.TicketBAI
 
         private static Result Check_CLAVE_REGIMEN_03_REBU(TaxBreakdownItem c)
         {
-            if (c.TaxRegime == RegimenIvaID.RegimenOrdenadoBienesUsados)
-                if (c.TaxModeID != ModoOperacionIvaID.OPERACIONES_SUJETAS_P_REP_DINV)
+            if (c.TaxRegime == RegimenIvaID.T03_BienesUsadosArteColeccion)
+                if (c.TaxModeID != ModoOperacionIvaID.T00_NoExentaSinInversionSujetoPasivo)
                     return Resources.Error_ClaveRegimen03_REBU.ToResult();
 
             return Result.OK_static;
@@ -106,8 +106,8 @@ namespace VellaLio.Taxes.TicketBAI
 
         private static Result Check_CLAVE_REGIMEN_04_ORO(TaxBreakdownItem c)
         {
-            if (c.TaxRegime == RegimenIvaID.RegimenOrdenadoObjetosOro)
-                if (c.TaxModeID != ModoOperacionIvaID.OPERACIONES_EN_RE && c.TaxModeID.IsExemption() == false)
+            if (c.TaxRegime == RegimenIvaID.T04_OroInversion)
+                if (c.TaxModeID != ModoOperacionIvaID.T50_NoExentaConInversionSujetoPasivo && c.TaxModeID.IsExemption() == false)
                     return Resources.Error_ClaveRegimen04_OroInversion.ToResult();
 
             return Result.OK_static;
@@ -115,16 +115,16 @@ namespace VellaLio.Taxes.TicketBAI
 
         private static Result Check_CLAVE_REGIMEN_07_BASIC_7(TaxBreakdownItem c)
         {
-            if (c.TaxRegime == RegimenIvaID.RegimenCriterioCaja)
+            if (c.TaxRegime == RegimenIvaID.T07_CriterioCaja)
             {
                 var modoIva = c.TaxModeID;
-                if (modoIva is not (ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_21
-                                 or ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_22
-                                 or ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_23_24
-                                 or ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_25
-                                 or ModoOperacionIvaID.OPERACIONES_EXENTAS_DONDE_CORRESPONDA
-                                 or ModoOperacionIvaID.OPERACIONES_EN_RE
-                                 or ModoOperacionIvaID.OPERACIONES_NO_SUJETAS_LOC_REGLAS
+                if (modoIva is not (ModoOperacionIvaID.T02_ExentaPorArt21
+                                 or ModoOperacionIvaID.T03_ExentaPorArt22
+                                 or ModoOperacionIvaID.T04_ExentaPorArt23
+                                 or ModoOperacionIvaID.T06_ExentaPorArt25
+                                 or ModoOperacionIvaID.T30_ExentaPorOtros
+                                 or ModoOperacionIvaID.T50_NoExentaConInversionSujetoPasivo
+                                 or ModoOperacionIvaID.T1002_NoSujetaRL
                                  or ModoOperacionIvaID.OPERACIONES_DESTINO_CANARIAS
                                  or ModoOperacionIvaID.OPERACIONES_DESTINO_CEUTA
                                  or ModoOperacionIvaID.OPERACIONES_DESTINO_MELILLA))
@@ -136,7 +136,7 @@ namespace VellaLio.Taxes.TicketBAI
 
         private static Result Check_CLAVE_REGIMEN_08_IGIC_IPSI(TaxBreakdownItem c)
         {
-            if (c.TaxRegime == RegimenIvaID.IGIC_IPSI)
+            if (c.TaxRegime == RegimenIvaID.T08_IPSI_IGIC)
                 if (c.TaxModeID != ModoOperacionIvaID.OPERACIONES_DESTINO_CANARIAS)
                     return Resources.Error_ClaveRegimenn08_IGIC_IPSI.ToResult();
 
@@ -147,23 +147,23 @@ namespace VellaLio.Taxes.TicketBAI
         {
             switch (tributo)
             {
-                case RegimenIvaID.ActividadesAgrenasPesca:
-                case RegimenIvaID.IGIC_IPSI:
-                case RegimenIvaID.RecargoEquivalencia:
-                case RegimenIvaID.RegimenGeneral:
-                case RegimenIvaID.RegimenOrdenadoBienesUsados:
+                case RegimenIvaID.T19_RegimenEspecialAgriculturaGanaderiaPesca:
+                case RegimenIvaID.T08_IPSI_IGIC:
+                case RegimenIvaID.T51_OperacionesEnRecargoDeEquivalencia:
+                case RegimenIvaID.T01_RegimenGeneral:
+                case RegimenIvaID.T03_BienesUsadosArteColeccion:
                 case RegimenIvaID.RegimenOrdenadoObjetosArte:
                 case RegimenIvaID.RegimenOrdenadoObjetosColeccion:
                 case RegimenIvaID.RegimenOrdenadoObjetosAntiguedad:
-                case RegimenIvaID.RegimenOrdenadoObjetosOro:
-                case RegimenIvaID.RegimenOrdenadoAgenciasViaje:
+                case RegimenIvaID.T04_OroInversion:
+                case RegimenIvaID.T05_AgenciasViaje:
                 case RegimenIvaID.RegimenOrdenadoSegundaManoAutos:
                 case RegimenIvaID.RegimenOrdenadoSegundaManoMotos:
                 case RegimenIvaID.RegimenOrdenadoSegundaManoBarco:
                 case RegimenIvaID.RegimenOrdenadoSegundaManoAvion:
                 case RegimenIvaID.RegimenOrdenadoSegundaManoBienesInmuebles:
                 case RegimenIvaID.RegimenModificacionAlteracionBienes:
-                case RegimenIvaID.RegimenCriterioCaja:
+                case RegimenIvaID.T07_CriterioCaja:
                     return true;
 
                 default: return false;
@@ -174,16 +174,16 @@ namespace VellaLio.Taxes.TicketBAI
         {
             switch (modoOperacion)
             {
-                case ModoOperacionIvaID.OPERACIONES_SUJETAS_P_REP_DINV:
-                case ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_20:
-                case ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_21:
-                case ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_22:
-                case ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_23_24:
-                case ModoOperacionIvaID.OPERACIONES_EXENTAS_ART_25:
-                case ModoOperacionIvaID.OPERACIONES_EXENTAS_DONDE_CORRESPONDA:
-                case ModoOperacionIvaID.OPERACIONES_NO_SUJETAS_ART_7_14:
-                case ModoOperacionIvaID.OPERACIONES_EN_RE:
-                case ModoOperacionIvaID.OPERACIONES_NO_SUJETAS_LOC_REGLAS:
+                case ModoOperacionIvaID.T00_NoExentaSinInversionSujetoPasivo:
+                case ModoOperacionIvaID.T01_ExentaPorArt20:
+                case ModoOperacionIvaID.T02_ExentaPorArt21:
+                case ModoOperacionIvaID.T03_ExentaPorArt22:
+                case ModoOperacionIvaID.T04_ExentaPorArt23:
+                case ModoOperacionIvaID.T06_ExentaPorArt25:
+                case ModoOperacionIvaID.T30_ExentaPorOtros:
+                case ModoOperacionIvaID.T1001_NoSujetaOT:
+                case ModoOperacionIvaID.T50_NoExentaConInversionSujetoPasivo:
+                case ModoOperacionIvaID.T1002_NoSujetaRL:
                 case ModoOperacionIvaID.OPERACIONES_DESTINO_CANARIAS:
                 case ModoOperacionIvaID.OPERACIONES_DESTINO_CEUTA:
                 case ModoOperacionIvaID.OPERACIONES_DESTINO_MELILLA:

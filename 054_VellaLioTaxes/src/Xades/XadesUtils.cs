@@ -21,6 +21,11 @@ public static class XadesUtils
     /// <summary>Digest method of the signature references (SHA-256), named by VerifactuFirma.</summary>
     public const string XMLSIGN_SHA256_URI = SignedXml.XmlDsigSHA256Url;
 
+    /// <summary>Fragments (from the '#') of the digest method URIs that TicketBaiFirma tells apart.</summary>
+    public const string HashAlgorithmSHA1 = "#sha1";
+    public const string HashAlgorithmSHA256 = "#sha256";
+    public const string HashAlgorithmSHA512 = "#sha512";
+
         /// <summary>
         /// Convierte un número de serie en hexadecimal a BigInt, para el elemento en el KeyInfo
         /// </summary>

@@ -286,7 +286,7 @@ public class TicketBaiTaxEngineBizkaia_1_2_2 : TaxEngine
         
         if (tsAvisoDuplicado)
         {
-			taxRegistry.CloudStatus = CloudStatus.Aceptado_Duplicado;      // Aviso Duplicado modifica el estado final del documento
+			taxRegistry.CloudStatus = CloudStatus.StatusAcceptedDuplicadaTime;      // Aviso Duplicado modifica el estado final del documento
         }
 
         if (!DateTime.TryParseExact(tsPresentationDate, "yyyy-MM-ddTHH:mm:ss.fffK", System.Globalization.CultureInfo.InvariantCulture, System.Globalization.DateTimeStyles.AssumeLocal, out var presentationDate))

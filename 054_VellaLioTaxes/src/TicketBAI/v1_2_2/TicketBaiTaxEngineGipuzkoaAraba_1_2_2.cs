@@ -8,7 +8,7 @@ using System.Net.Http.Headers;
 using System.Security.Authentication;
 using System.Security.Cryptography.X509Certificates;
 using System.Text;
-using TaxSystemDTO = VellaLio.Taxes.Shared.TaxSystemDTO;
+using TaxSystemDTO = VellaLio.Taxes.TaxSystemDTO;
 
 namespace VellaLio.Taxes.TicketBAI.v1_2_2;
 
@@ -55,7 +55,7 @@ public class TicketBaiTaxEngineGipuzkoaAraba_1_2_2 : TaxEngine
             AutomaticDecompression = DecompressionMethods.GZip | DecompressionMethods.Deflate,
         };
 
-        _httpClientHandler.ClientCertificates.Add((X509Certificate)sellerInfoOnDate.CertificateInfo.Certificate!);
+        _httpClientHandler.ClientCertificates.Add((System.Security.Cryptography.X509Certificates.X509Certificate)sellerInfoOnDate.CertificateInfo.Certificate!);
 
         return Result.OK_static;
     }
@@ -101,7 +101,7 @@ public class TicketBaiTaxEngineGipuzkoaAraba_1_2_2 : TaxEngine
 
             {
                 var url = _urlLroe_alta;
-                if (taxRegistry.CloudStatus != CloudStatus.CorrectoRegistrado)
+                if (taxRegistry.CloudStatus != CloudStatus.Unsent)
                     url = _urlLroe_correcion;
                 
                 var request = BuilRequest(url, taxRegistry);
@@ -192,7 +192,7 @@ public class TicketBaiTaxEngineGipuzkoaAraba_1_2_2 : TaxEngine
             estado = EstadoEnvio.Incorrecto;
         taxRegistry.ComputeClodstatus(estado);
         if (isDuplicated)
-            taxRegistry.CloudStatus = CloudStatus.PseudoDuplicado;
+            taxRegistry.CloudStatus = CloudStatus.StatusAcceptedDuplicadaTime;
         taxRegistry.CloudErrorCode = accumulatedErrorCode ?? "";
         taxRegistry.CloudErrorMessage = accumulatedErrorMessage ?? "";
         taxRegistry.CloudTrackingCode = _nRC ?? "";

@@ -44,12 +44,12 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
             return documentType switch
             {
                 IdDocumentTypeID.NIF => IDTypeType.Item02,
-                IdDocumentTypeID.Pasaporte => IDTypeType.Item03,
-                IdDocumentTypeID.Otro => IDTypeType.Item05,
-                IdDocumentTypeID.PersonaFisicaNoResidente => IDTypeType.Item04,
-                IdDocumentTypeID.NIFRepresentanteFiscal => IDTypeType.Item06,
-                IdDocumentTypeID.IdentificacionFiscalExtranjero => IDTypeType.Item06,
-                IdDocumentTypeID.SinIdentificacion => IDTypeType.Item06,
+                IdDocumentTypeID.PASSPORT => IDTypeType.Item03,
+                IdDocumentTypeID.OTHER => IDTypeType.Item05,
+                IdDocumentTypeID.FOREIGN_OFFICIAL_ID => IDTypeType.Item04,
+                IdDocumentTypeID.RESIDENCE_CERT => IDTypeType.Item06,
+                IdDocumentTypeID.EU_VAT => IDTypeType.Item06,
+                IdDocumentTypeID.NO_ID => IDTypeType.Item06,
                 _ => IDTypeType.Item06,
             };
         }
@@ -58,11 +58,11 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
         {
             return documentType switch
             {
-                FiscalDocumentTypeID.FacturaRectenAlbaràGranTje => ClaveTipoFacturaType.R1,
-                FiscalDocumentTypeID.FacturaRectifRefExtActRelacDest => ClaveTipoFacturaType.R2,
-                FiscalDocumentTypeID.FacturaRectiOperacEntreEmpresasPais => ClaveTipoFacturaType.R3,
-                FiscalDocumentTypeID.FacturaRectifCoefDedduccIvaCobroTpv => ClaveTipoFacturaType.R4,
-                FiscalDocumentTypeID.FacturaRectiSituTributAeatTicketBai => ClaveTipoFacturaType.R5,
+                FiscalDocumentTypeID.FacturaRectif => ClaveTipoFacturaType.R1,
+                FiscalDocumentTypeID.FacturaRectifArt80_3 => ClaveTipoFacturaType.R2,
+                FiscalDocumentTypeID.FacturaRectifArt80_4 => ClaveTipoFacturaType.R3,
+                FiscalDocumentTypeID.FacturaRectifResto => ClaveTipoFacturaType.R4,
+                FiscalDocumentTypeID.FacturaRectifDeFraSimplif => ClaveTipoFacturaType.R5,
                 _ => ClaveTipoFacturaType.R1,
             };
         }
@@ -99,19 +99,19 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
             InvoicingInfo ii = document.InvoicingInformation;
             switch (seller.TaxRegionID)
             {
-                case TaxRegionID.Gipuzkoa:
+                case TaxRegionID.FORAL_GIPUZKOA:
                     return !ii.BuyerInfo.EsDocumentoResidenteFiscalEspanyol();
-                case TaxRegionID.Bizkaia:
+                case TaxRegionID.FORAL_BIZKAIA:
                     if (ii.FiscalDocumentTypeID.EsFraCompleta())
                     {
                         if (!ii.BuyerInfo.EsDocumentoResidenteFiscalEspanyol()) return true;
-                        if (document.ContainsTaxRegime(RegimenIvaID.RecEquivalenciaOIRPF)) return true;
+                        if (document.ContainsTaxRegime(RegimenIvaID.T51_OperacionesEnRecargoDeEquivalencia)) return true;
                     }
                     return false;
-                case TaxRegionID.Araba:
-                    if (ii.FiscalDocumentTypeID == FiscalDocumentTypeID.FacturaRectifRefExtActRelacDest && ii.BuyerInfo.DocumentTypeID == IdDocumentTypeID.NIF)
+                case TaxRegionID.FORAL_ARABA:
+                    if (ii.FiscalDocumentTypeID == FiscalDocumentTypeID.FacturaRectifArt80_3 && ii.BuyerInfo.DocumentTypeID == IdDocumentTypeID.NIF)
                         return true;
-                    if (ii.FiscalDocumentTypeID == FiscalDocumentTypeID.FacturaRectifRefExtActRelacDest || ii.FiscalDocumentTypeID == FiscalDocumentTypeID.FacturaRectiOperacEntreEmpresasPais)
+                    if (ii.FiscalDocumentTypeID == FiscalDocumentTypeID.FacturaRectifArt80_3 || ii.FiscalDocumentTypeID == FiscalDocumentTypeID.FacturaRectifArt80_4)
                         return false;
                     return !ii.BuyerInfo.EsDocumentoResidenteFiscalEspanyol();
                 default:
@@ -202,25 +202,25 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
         {
             List<DetalleNoExentaType> list = new List<DetalleNoExentaType>();
 
-            var grupo1List = document.ReadOnlyBreakdown.FiltroNoExenta(TipoOperacionIvaID.S, false, filter);
+            var grupo1List = document.ReadOnlyBreakdown.FiltroNoExenta(TipoOperacionIvaID.SujetaNoExenta, false, filter);
             if (grupo1List.Count > 0)
             {
                 list.Add(CreateDetalleNoExenta(grupo1List, filter));
             }
 
-            var grupo2List = document.ReadOnlyBreakdown.FiltroNoExenta(TipoOperacionIvaID.S, true, filter);
+            var grupo2List = document.ReadOnlyBreakdown.FiltroNoExenta(TipoOperacionIvaID.SujetaNoExenta, true, filter);
             if (grupo2List.Count > 0)
             {
                 list.Add(CreateDetalleNoExenta(grupo2List, filter));
             }
 
-            var grupo3List = document.ReadOnlyBreakdown.FiltroNoExenta(TipoOperacionIvaID.SInversion, false, filter);
+            var grupo3List = document.ReadOnlyBreakdown.FiltroNoExenta(TipoOperacionIvaID.SujetaNoExentaInversionSujetoPasivo, false, filter);
             if (grupo3List.Count > 0)
             {
                 list.Add(CreateDetalleNoExenta(grupo3List, filter));
             }
 
-            var grupo4List = document.ReadOnlyBreakdown.FiltroNoExenta(TipoOperacionIvaID.SInversion, true, filter);
+            var grupo4List = document.ReadOnlyBreakdown.FiltroNoExenta(TipoOperacionIvaID.SujetaNoExentaInversionSujetoPasivo, true, filter);
             if (grupo4List.Count > 0)
             {
                 list.Add(CreateDetalleNoExenta(grupo4List, filter));
@@ -243,9 +243,9 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
         {
             return mode switch
             {
-                ModoOperacionIvaID.General => TipoOperacionSujetaNoExentaType.S1,
-                ModoOperacionIvaID.GeneralINV => TipoOperacionSujetaNoExentaType.S2,
-                ModoOperacionIvaID.IntermediacionTouroperador => TipoOperacionSujetaNoExentaType.S2,
+                ModoOperacionIvaID.T00_NoExentaSinInversionSujetoPasivo => TipoOperacionSujetaNoExentaType.S1,
+                ModoOperacionIvaID.T50_NoExentaConInversionSujetoPasivo => TipoOperacionSujetaNoExentaType.S2,
+                ModoOperacionIvaID.T51_NoExentaSinInversionConInversionSujetoPasivo => TipoOperacionSujetaNoExentaType.S2,
                 _ => TipoOperacionSujetaNoExentaType.S1,
             };
         }
@@ -271,7 +271,7 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
 
         private static List<DetalleExentaType> CreateDetallesExenta(FiscalDocument document, ProductOrServiceOrAny filter)
         {
-            var grupos = document.ReadOnlyBreakdown.FiltraPorTipoOperacion(TipoOperacionIvaID.E, filter).AgrupaPorModoIVA();
+            var grupos = document.ReadOnlyBreakdown.FiltraPorTipoOperacion(TipoOperacionIvaID.SujetaExenta, filter).AgrupaPorModoIVA();
             return grupos.Select(x => CreateDetalleExenta(x, filter)).ToList();
         }
 
@@ -288,20 +288,20 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
         {
             return mode switch
             {
-                ModoOperacionIvaID.ExencArt20 => CausaExencionType.E1,
-                ModoOperacionIvaID.ExencArt21 => CausaExencionType.E2,
-                ModoOperacionIvaID.ExencArt22 => CausaExencionType.E3,
-                ModoOperacionIvaID.ExencArt23_24 => CausaExencionType.E4,
-                ModoOperacionIvaID.ExencArt24 => CausaExencionType.E4,
-                ModoOperacionIvaID.ExencArt25 => CausaExencionType.E5,
-                ModoOperacionIvaID.ExencArt26 => CausaExencionType.E6,
+                ModoOperacionIvaID.T01_ExentaPorArt20 => CausaExencionType.E1,
+                ModoOperacionIvaID.T02_ExentaPorArt21 => CausaExencionType.E2,
+                ModoOperacionIvaID.T03_ExentaPorArt22 => CausaExencionType.E3,
+                ModoOperacionIvaID.T04_ExentaPorArt23 => CausaExencionType.E4,
+                ModoOperacionIvaID.T05_ExentaPorArt24 => CausaExencionType.E4,
+                ModoOperacionIvaID.T06_ExentaPorArt25 => CausaExencionType.E5,
+                ModoOperacionIvaID.T30_ExentaPorOtros => CausaExencionType.E6,
                 _ => CausaExencionType.E1,
             };
         }
 
         private static List<DetalleNoSujeta> CreateDetallesNoSujeta(FiscalDocument document, ProductOrServiceOrAny filter)
         {
-            var grupos = document.ReadOnlyBreakdown.FiltraPorTipoOperacion(TipoOperacionIvaID.N, filter).AgrupaPorModoIVA();
+            var grupos = document.ReadOnlyBreakdown.FiltraPorTipoOperacion(TipoOperacionIvaID.NoSujeta, filter).AgrupaPorModoIVA();
             return grupos.Select(x => CreateDetalleNoSujeta(x, filter)).ToList();
         }
 
@@ -318,10 +318,10 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
         {
             return mode switch
             {
-                ModoOperacionIvaID.OpNoSujetaArt7 => CausaNoSujetaType.OT,
-                ModoOperacionIvaID.PrestSerTransp => CausaNoSujetaType.RL,
-                ModoOperacionIvaID.OpNoSujetaArt14j2 => CausaNoSujetaType.VT,
-                ModoOperacionIvaID.InvSujPasivoNoSujeta => CausaNoSujetaType.IE,
+                ModoOperacionIvaID.T1001_NoSujetaOT => CausaNoSujetaType.OT,
+                ModoOperacionIvaID.T1002_NoSujetaRL => CausaNoSujetaType.RL,
+                ModoOperacionIvaID.T1003_NoSujetaVT => CausaNoSujetaType.VT,
+                ModoOperacionIvaID.T1004_NoSujetaIE => CausaNoSujetaType.IE,
                 _ => CausaNoSujetaType.OT,
             };
         }
@@ -359,23 +359,23 @@ namespace VellaLio.Documents.TicketBAI.v1_2_2
         {
             return regimen switch
             {
-                RegimenIvaID.GeneralGoA => IdOperacionesTrascendenciaTributariaType.Item01,
-                RegimenIvaID.GeneralGarantias => IdOperacionesTrascendenciaTributariaType.Item02,
-                RegimenIvaID.GeneralDeposito => IdOperacionesTrascendenciaTributariaType.Item03,
-                RegimenIvaID.GeneralADTExpress => IdOperacionesTrascendenciaTributariaType.Item04,
-                RegimenIvaID.GeneralRecargoOIRPF => IdOperacionesTrascendenciaTributariaType.Item05,
-                RegimenIvaID.GeneralPagosAdelantadoOComisiones => IdOperacionesTrascendenciaTributariaType.Item06,
-                RegimenIvaID.SimplificadoBizkaia => IdOperacionesTrascendenciaTributariaType.Item07,
-                RegimenIvaID.AgricultorOServiciosAgricolas => IdOperacionesTrascendenciaTributariaType.Item08,
-                RegimenIvaID.Esh => IdOperacionesTrascendenciaTributariaType.Item09,
-                RegimenIvaID.EshAdel => IdOperacionesTrascendenciaTributariaType.Item10,
-                RegimenIvaID.EshOImpBebErs => IdOperacionesTrascendenciaTributariaType.Item11,
-                RegimenIvaID.Arrendamiento => IdOperacionesTrascendenciaTributariaType.Item14,
-                RegimenIvaID.Agrupada => IdOperacionesTrascendenciaTributariaType.Item15,
-                RegimenIvaID.TouroperadorNoVmu => IdOperacionesTrascendenciaTributariaType.Item19,
-                RegimenIvaID.RecargoEquivalencia => IdOperacionesTrascendenciaTributariaType.Item51,
-                RegimenIvaID.RegimenSimplificado => IdOperacionesTrascendenciaTributariaType.Item52,
-                RegimenIvaID.NoSujetoIva => IdOperacionesTrascendenciaTributariaType.Item53,
+                RegimenIvaID.T01_RegimenGeneral => IdOperacionesTrascendenciaTributariaType.Item01,
+                RegimenIvaID.T02_Exportacion => IdOperacionesTrascendenciaTributariaType.Item02,
+                RegimenIvaID.T03_BienesUsadosArteColeccion => IdOperacionesTrascendenciaTributariaType.Item03,
+                RegimenIvaID.T04_OroInversion => IdOperacionesTrascendenciaTributariaType.Item04,
+                RegimenIvaID.T05_AgenciasViaje => IdOperacionesTrascendenciaTributariaType.Item05,
+                RegimenIvaID.T06_EntidadesEnIVA_Avanzado => IdOperacionesTrascendenciaTributariaType.Item06,
+                RegimenIvaID.T07_CriterioCaja => IdOperacionesTrascendenciaTributariaType.Item07,
+                RegimenIvaID.T08_IPSI_IGIC => IdOperacionesTrascendenciaTributariaType.Item08,
+                RegimenIvaID.T09_AgenciasViaje2 => IdOperacionesTrascendenciaTributariaType.Item09,
+                RegimenIvaID.T10_Honorarios => IdOperacionesTrascendenciaTributariaType.Item10,
+                RegimenIvaID.T11_ArrendamientoLocalNegocioConRetencion => IdOperacionesTrascendenciaTributariaType.Item11,
+                RegimenIvaID.T14_PendienteDevengo1 => IdOperacionesTrascendenciaTributariaType.Item14,
+                RegimenIvaID.T15_PendienteDevengo2 => IdOperacionesTrascendenciaTributariaType.Item15,
+                RegimenIvaID.T19_RegimenEspecialAgriculturaGanaderiaPesca => IdOperacionesTrascendenciaTributariaType.Item19,
+                RegimenIvaID.T51_OperacionesEnRecargoDeEquivalencia => IdOperacionesTrascendenciaTributariaType.Item51,
+                RegimenIvaID.T52_OperacionesEnRegimenSimplificado => IdOperacionesTrascendenciaTributariaType.Item52,
+                RegimenIvaID.T53_NoEsEmpresarioProfesional => IdOperacionesTrascendenciaTributariaType.Item53,
                 _ => IdOperacionesTrascendenciaTributariaType.Item01,
             };
         }

@@ -96,7 +96,7 @@ namespace VellaLio.Taxes.Renverel_Net.ControlFiscal
 				var fraRateTax = fraLinea.PorcentajeIVA;
 				var fraRateTaxModeID = fraLinea.IvaModo;
 				if (fraRateTax != 0 && fraRateTaxModeID.IsExemption()) {
-					fraLinea.IvaModo = ModoOperacionIvaID.Normal;
+					fraLinea.IvaModo = ModoOperacionIvaID.T00_NoExentaSinInversionSujetoPasivo;
 				}
 				//----------------------------------------------------------------------------------------
 				if (fraLinea.Total_Sin_Dto_Linea > fraLinea.Cantidad * fraLinea.Precio) {

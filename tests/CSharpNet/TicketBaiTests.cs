@@ -1,0 +1,52 @@
+using System.Text;
+using System.Text.RegularExpressions;
+using VellaLio.Documents.TicketBAI.v1_2_2;
+using VellaLio.Taxes;
+using Xunit;
+using static Backend.Tests.Net.VellaLioTaxesTests;
+
+namespace Backend.Tests.Net
+{
+    public class TicketBaiTests
+    {
+        // CRC-8 as the TicketBAI specification defines it (x^8+x^2+x+1, start 0, most significant bit first),
+        // worked bit by bit over the text's bytes.
+        static int Crc8(string text) => Encoding.UTF8.GetBytes(text).Aggregate(0, (crc, b) =>
+            Enumerable.Range(0, 8).Aggregate(crc ^ b, (c, _) => (c & 0x80) == 0 ? (c << 1) & 0xFF : ((c << 1) ^ 0x07) & 0xFF));
+
+        // 054/056: two invoices registered under TicketBAI Gipuzkoa (the factory's engine for the seller's region):
+        // each signed with its identifier TBAI-NIF-DDMMYY-signature-CRC, the second chained to the first.
+        [Fact]
+        public void GipuzkoaInvoicesAreSignedIdentifiedAndChained()
+        {
+            // the specification's worked example: TBAI-00000006Y-251019-btFpwP8dcLGAF-237
+            Assert.Equal(237, Crc8("TBAI-00000006Y-251019-btFpwP8dcLGAF-"));
+
+            var tsm = Manager(Certificate(), region: TaxRegionID.FORAL_GIPUZKOA);
+            var first = tsm.RegistroAlta(Invoice(tsm, 1, 1.50m));
+            Assert.True(first.IsOK, Errors(first));
+            var second = tsm.RegistroAlta(Invoice(tsm, 2, 2.20m));
+            Assert.True(second.IsOK, Errors(second));
+
+            foreach (var r in new[] { first.Value, second.Value })
+            {
+                var id = Regex.Match(r.DocumentIdentifier, @"^(TBAI-12345678Z-(\d{6})-(.{13})-)(\d{3})$");
+                Assert.True(id.Success, r.DocumentIdentifier);
+                Assert.Equal(r.GenerationDateTime.ToString("ddMMyy"), id.Groups[2].Value);
+                Assert.Equal(r.Hash.Substring(0, 13), id.Groups[3].Value);
+                Assert.Equal(Crc8(id.Groups[1].Value), int.Parse(id.Groups[4].Value));
+                Assert.Equal(r.DocumentIdentifier, r.DocumentIdentifierSub1 + r.DocumentIdentifierSub2);
+            }
+
+            Assert.Equal("", first.Value.PreviousDocHash);
+            Assert.Equal(first.Value.Hash, second.Value.PreviousDocHash);
+            var tbai = XmlUtils.XmlDocumentZipToObject<TicketBai>(second.Value.XmlZipRegistry);
+            Assert.Equal("2", tbai.Factura.CabeceraFactura.NumFactura);
+            Assert.Equal("4.40", tbai.Factura.DatosFactura.ImporteTotalFactura);
+            Assert.Equal("1", tbai.HuellaTBAI.EncadenamientoFacturaAnterior.NumFacturaAnterior);
+            Assert.Equal(first.Value.Hash, tbai.HuellaTBAI.EncadenamientoFacturaAnterior.SignatureValueFirmaFacturaAnterior);
+            var iva = Assert.IsType<DesgloseFacturaType>(tbai.Factura.TipoDesglose.Item).Sujeta.NoExenta.Single().DesgloseIVA.Single();
+            Assert.Equal(("4.00", "0.40"), (iva.BaseImponible, iva.CuotaImpuesto));
+        }
+    }
+}
