@@ -48,5 +48,40 @@ namespace Backend.Tests.Net
             var iva = Assert.IsType<DesgloseFacturaType>(tbai.Factura.TipoDesglose.Item).Sujeta.NoExenta.Single().DesgloseIVA.Single();
             Assert.Equal(("4.00", "0.40"), (iva.BaseImponible, iva.CuotaImpuesto));
         }
+
+        // 054: an invoice registered under TicketBAI Bizkaia (the factory's Bizkaia engine): signed and identified,
+        // without the line detail that Bizkaia's version leaves out, its QR on Bizkaia's address.
+        [Fact]
+        public void BizkaiaInvoiceIsRegistered()
+        {
+            var tsm = Manager(Certificate(), region: TaxRegionID.FORAL_BIZKAIA);
+            var registered = tsm.RegistroAlta(Invoice(tsm, 1, 1.50m));
+            Assert.True(registered.IsOK, Errors(registered));
+
+            Assert.Matches(@"^TBAI-12345678Z-\d{6}-.{13}-\d{3}$", registered.Value.DocumentIdentifier);
+            Assert.Equal(FiscalControlVersionID.TBAI_BIZKAIA_1_2_2, registered.Value.FiscalControlVersionID);
+            Assert.StartsWith("https://pruesarrerak.bizkaia.eus/", registered.Value.QR);
+            var tbai = XmlUtils.XmlDocumentZipToObject<TicketBai>(registered.Value.XmlZipRegistry);
+            Assert.Equal("3.00", tbai.Factura.DatosFactura.ImporteTotalFactura);
+            Assert.DoesNotContain("<DetallesFactura", ZipUtils.UnzipBytes(registered.Value.XmlZipRegistry));
+        }
+
+        // 054: Bizkaia's validator refuses a seller whose type leaves the activity heading (epígrafe) to it when the
+        // heading is missing, and takes it once given.
+        [Fact]
+        public void BizkaiaRefusesSellerWithoutActivityHeading()
+        {
+            var tsm = NewManager();
+            var seller = Seller(Certificate(), TaxRegionID.FORAL_BIZKAIA);
+            seller.Type = InvoiceIssuerType.Undefined;
+
+            var refused = tsm.AddSeller(seller);
+            Assert.True(refused.HasErrors);
+            Assert.Equal("HV.1.0.16", refused.Messages[0].Id);
+
+            seller.ES_BI_EpigrafePorDefecto = "101100";
+            var added = tsm.AddSeller(seller);
+            Assert.True(added.IsOK, Errors(added));
+        }
     }
 }

@@ -33,6 +33,14 @@ namespace Backend.Tests.Net
 
         internal static TaxSystemManager Manager(X509Certificate2 cert, string systemId = "01", TaxRegionID region = TaxRegionID.AEAT_PENINSULA_BALEARES)
         {
+            var tsm = NewManager(systemId);
+            var added = tsm.AddSeller(Seller(cert, region));
+            Assert.True(added.IsOK, Errors(added));
+            return tsm;
+        }
+
+        internal static TaxSystemManager NewManager(string systemId = "01")
+        {
             var software = new SoftwareInfo
             {
                 SoftwareName = "Pruebas", VeriFactuID = systemId, Version = "1.0",
@@ -41,23 +49,22 @@ namespace Backend.Tests.Net
                 TicketBaiSoftwareLicenseTestBizkaia = "", TicketBaiSoftwareLicenseTestGipuzkoa = "",
                 TaxRoundingModeID = TaxRoundingModeID.LinePreference,
             };
-            var tsm = new TaxSystemManager(TimeProvider.System, software, "OWNER", "INST1", null);
-            var added = tsm.AddSeller(new SellerInfo
-            {
-                TaxRegionID = region,
-                SellerNIF = NIF,
-                Name = "EMISOR DE PRUEBAS",
-                Type = InvoiceIssuerType.LegalEntity,
-                RegimenIvaID = RegimenIvaID.T01_RegimenGeneral,
-                TaxControlEnabled = true,
-                TaxControlTestMode = true,
-                TaxControlStartDate = new DateOnly(2025, 1, 1),
-                TaxSendingMode = TaxSendingMode.Pruebas,
-                SigningCertificate = cert,
-            });
-            Assert.True(added.IsOK, string.Join("; ", added.Messages.Select(m => m.Id + " " + m.Description)));
-            return tsm;
+            return new TaxSystemManager(TimeProvider.System, software, "OWNER", "INST1", null);
         }
+
+        internal static SellerInfo Seller(X509Certificate2 cert, TaxRegionID region) => new SellerInfo
+        {
+            TaxRegionID = region,
+            SellerNIF = NIF,
+            Name = "EMISOR DE PRUEBAS",
+            Type = InvoiceIssuerType.LegalEntity,
+            RegimenIvaID = RegimenIvaID.T01_RegimenGeneral,
+            TaxControlEnabled = true,
+            TaxControlTestMode = true,
+            TaxControlStartDate = new DateOnly(2025, 1, 1),
+            TaxSendingMode = TaxSendingMode.Pruebas,
+            SigningCertificate = cert,
+        };
 
         internal static FiscalDocument Invoice(TaxSystemManager tsm, int number, decimal price)
         {

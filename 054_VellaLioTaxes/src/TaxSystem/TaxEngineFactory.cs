@@ -13,9 +13,7 @@ public static class TaxEngineFactory {
         {
             FiscalControlVersionID.NONE => new TaxEngineNeutro(FiscalControlVersion_Set.NOCONTROL_1_0, timeProvider),
             FiscalControlVersionID.TBAI_ARABA_1_2_2 => new TicketBaiTaxEngineGipuzkoaAraba_1_2_2(FiscalControlVersion_Set.TBAI_ARABA_1_2_2, timeProvider),
-#if TICKETBAI // the Bizkaia engine stays out of the build until its LROE types are had (see README)
             FiscalControlVersionID.TBAI_BIZKAIA_1_2_2 => new TicketBaiTaxEngineBizkaia_1_2_2(FiscalControlVersion_Set.TBAI_BIZKAIA_1_2_2, timeProvider, serialization),
-#endif
             FiscalControlVersionID.TBAI_GIPUZKOA_1_2_2 => new TicketBaiTaxEngineGipuzkoaAraba_1_2_2(FiscalControlVersion_Set.TBAI_GIPUZKOA_1_2_2, timeProvider),
             FiscalControlVersionID.VERIFACTU_1_0 => new VeriFactuTaxEngine_1_0_1(FiscalControlVersion_Set.VERIFACTU_1_0, timeProvider),
             _ => null,

@@ -60,7 +60,7 @@ public class TicketBaiTaxEngineBizkaia_1_2_2 : TaxEngine
         };
         _httpClientHandler.ClientCertificates.Add(sellerInfoOnDate.CertificateInfo.Certificate);
 
-        return Result.OK;
+        return Result.OK_static;
     }
     
     /// <summary>
@@ -104,7 +104,7 @@ public class TicketBaiTaxEngineBizkaia_1_2_2 : TaxEngine
 
         _Serialization.AppendTicketBaiExtension(taxRegistryInicial, fiscalDocument, taxSystemDTO.SellerInfo);
         
-        return Result.OK;
+        return Result.OK_static;
     }
 
     /// <summary>
@@ -426,9 +426,9 @@ public class TicketBaiTaxEngineBizkaia_1_2_2 : TaxEngine
     // Obtiene el número de modelo en función del "Modelo de facturacion definido en el sistema fiscal instalado"
     private string GetModelNumber(SellerInfo sellerInfo) => sellerInfo.Type switch
     {
-        InvoiceIssuerType.SociedadesIS_PagosFraccionados => "140",
-        InvoiceIssuerType.SociedadesIS_LiquidacionDeclaracion  => "504",
-        InvoiceIssuerType.Standar_OSS => "504",
+        InvoiceIssuerType.Person => "140",
+        InvoiceIssuerType.LegalEntity  => "504",
+        InvoiceIssuerType.CommunityOfGoods => "504",
         _ =>  ""    // Error
     };
 
