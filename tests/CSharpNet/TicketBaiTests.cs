@@ -14,7 +14,7 @@ namespace Backend.Tests.Net
         static int Crc8(string text) => Encoding.UTF8.GetBytes(text).Aggregate(0, (crc, b) =>
             Enumerable.Range(0, 8).Aggregate(crc ^ b, (c, _) => (c & 0x80) == 0 ? (c << 1) & 0xFF : ((c << 1) ^ 0x07) & 0xFF));
 
-        // 054/056: two invoices registered under TicketBAI Gipuzkoa (the factory's engine for the seller's region):
+        // 054: two invoices registered under TicketBAI Gipuzkoa (the factory's engine for the seller's region):
         // each signed with its identifier TBAI-NIF-DDMMYY-signature-CRC, the second chained to the first.
         [Fact]
         public void GipuzkoaInvoicesAreSignedIdentifiedAndChained()
