@@ -131,4 +131,16 @@ public static class Resources
     public static string Country_OTROS => "Otros países";
     public static string Error_RegistrosNumeroNecesarios => "el número de respuestas no coincide con el de registros enviados";
     public static string Error_RegistroNoCorrespondeRespuesta => "la respuesta no corresponde al registro enviado";
+    // Texts of TicketBaiFirma's messages (TicketBAI/TicketBaiFirma.cs).
+    public static string Excepcion_firmando => "TICKETBAI_EXCEPCION_FIRMANDO";
+    public static string Error => "TICKETBAI_DOCUMENT_EMPTY_OR_INVALID";
+    public static string Mensaje_vacio => "Documento vacío o inválido";
+    public static string Error_Firmando => "TICKETBAI_ERROR_FIRMANDO";
+    public static string Certificado_no_valido => "Certificado no válido";
+    public static string Error_al_firmar => "Error al firmar: ";
+    // Texts of the Bizkaia engine (TicketBAI/v1_2_2/TicketBaiTaxEngineBizkaia_1_2_2.cs): the LROE section its
+    // submissions open (income and invoices with TicketBAI, 1.1, as 057's LROE_AltaBizkaia sends it) and its errors.
+    public static string AppendHeaderBizkaia_Apartado_Apertura => "1.1";
+    public static string Error_TaxEngineBizkaia_ModeloNoDefinido_Template => "El tipo de emisor no define el modelo LROE (140 o 240) del envío";
+    public static string Error_TaxEngineBizkaia_EpigrafeNoDefinido_Template => "El emisor no tiene epígrafe por defecto, que el modelo 140 requiere";
 }
