@@ -7693,6 +7693,32 @@ CREATE TABLE [dbo].[TerminalesSeries] (
 )
 GO
 
+CREATE TABLE [dbo].[TerminalesTipoPrecio] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Turno] decimal(3, 0) NOT NULL,
+    [Tipo_Precio] decimal(1, 0) NULL,
+    [Hora_Feliz] bit NULL,
+    CONSTRAINT [PK_TerminalesTipoPrecio] PRIMARY KEY ([Codigo], [Turno])
+)
+GO
+
+CREATE TABLE [dbo].[TerminalesEmpleados] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Empleado] decimal(6, 0) NULL,
+    CONSTRAINT [PK_TerminalesEmpleados] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[TerminalesBloqueosAperturaCaja] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Fecha_Inicial] datetime NULL,
+    [Fecha_Final] datetime NULL,
+    CONSTRAINT [PK_TerminalesBloqueosAperturaCaja] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Tpv_Articulos] (
     [Codigo] decimal(18, 2) NOT NULL,
     [Descripcion] nvarchar(40) NULL,

@@ -73,240 +73,240 @@ Partial Public Class ArticleImporter
 
             customer.Nuevo(fatsRow.CampoCodigo(1))
 
-            customer.aghr.Nombre_Fiscal = fatsRow.CampoString(2)
-            customer.aghr.Nombre_Fiscal_Largo = ""
-            customer.aghr.Nombre_Comercial = fatsRow.CampoString(39)
-            customer.aghr._Alias = fatsRow.CampoString(2)
-            customer.aghr.Direccion = fatsRow.CampoString(3)
-            customer.aghr.Codigo_Postal = fatsRow.CampoString(5)
-            customer.aghr.Poblacion = fatsRow.CampoString(4)
-            customer.aghr.Provincia = fatsRow.CampoString(6)
-            customer.aghr.Tel_Fijo = fatsRow.CampoString(7)
-            customer.aghr.Tel_Movil = fatsRow.CampoString(8)
-            customer.aghr.CodigoPaisResidencia_Cliente = 0
-            customer.aghr.TipoDocumento_Cliente = 1
-            customer.aghr.Nif = fatsRow.CampoString(9)
-            customer.aghr.E_Mail = fatsRow.CampoString(35)
-            customer.aghr.Observaciones = fatsRow.CampoString(11)
+            customer.CustomerRow.Nombre_Fiscal = fatsRow.CampoString(2)
+            customer.CustomerRow.Nombre_Fiscal_Largo = ""
+            customer.CustomerRow.Nombre_Comercial = fatsRow.CampoString(39)
+            customer.CustomerRow._Alias = fatsRow.CampoString(2)
+            customer.CustomerRow.Direccion = fatsRow.CampoString(3)
+            customer.CustomerRow.Codigo_Postal = fatsRow.CampoString(5)
+            customer.CustomerRow.Poblacion = fatsRow.CampoString(4)
+            customer.CustomerRow.Provincia = fatsRow.CampoString(6)
+            customer.CustomerRow.Tel_Fijo = fatsRow.CampoString(7)
+            customer.CustomerRow.Tel_Movil = fatsRow.CampoString(8)
+            customer.CustomerRow.CodigoPaisResidencia_Cliente = 0
+            customer.CustomerRow.TipoDocumento_Cliente = 1
+            customer.CustomerRow.Nif = fatsRow.CampoString(9)
+            customer.CustomerRow.E_Mail = fatsRow.CampoString(35)
+            customer.CustomerRow.Observaciones = fatsRow.CampoString(11)
 
-            customer.aghr.Descuento = fatsRow.CampoDecimal(10)
-            customer.aghr.Cliente_Habitual = fatsRow.CampoLogico(20)
-            customer.aghr.Tipo_Precio = fatsRow.CampoDecimal(22, 1)
-            customer.aghr.Forma_Pago = fatsRow.CampoDecimal(23, 1)
-            customer.aghr.Recargo_Equiv = fatsRow.CampoLogico(24)
-            customer.aghr.Dia_Pago1 = fatsRow.CampoDecimal(25)
-            customer.aghr.Dia_Pago2 = fatsRow.CampoDecimal(26)
+            customer.CustomerRow.Descuento = fatsRow.CampoDecimal(10)
+            customer.CustomerRow.Cliente_Habitual = fatsRow.CampoLogico(20)
+            customer.CustomerRow.Tipo_Precio = fatsRow.CampoDecimal(22, 1)
+            customer.CustomerRow.Forma_Pago = fatsRow.CampoDecimal(23, 1)
+            customer.CustomerRow.Recargo_Equiv = fatsRow.CampoLogico(24)
+            customer.CustomerRow.Dia_Pago1 = fatsRow.CampoDecimal(25)
+            customer.CustomerRow.Dia_Pago2 = fatsRow.CampoDecimal(26)
 
             ' The account is built by concatenating fields 33, 32 and 27 in that order. For
             ' example, "A" & "B" & "C" gives "ABC".
-            customer.aghr.Cuenta_Corriente = fatsRow.CampoString(33) & fatsRow.CampoString(32) & fatsRow.CampoString(27)
+            customer.CustomerRow.Cuenta_Corriente = fatsRow.CampoString(33) & fatsRow.CampoString(32) & fatsRow.CampoString(27)
             ' The source flag is inverted. True in field 34 means priced delivery notes, so
             ' Albaranes_No_Valorados becomes False.
-            customer.aghr.Albaranes_No_Valorados = Not fatsRow.CampoLogico(34)
+            customer.CustomerRow.Albaranes_No_Valorados = Not fatsRow.CampoLogico(34)
 
-            customer.aghr.SEPA_BIC = ""
-            customer.aghr.SEPA_Codigo_Mandato = ""
-            customer.aghr.SEPA_Codigo_Pais = ""
-            customer.aghr.SEPA_Comunicar_Ref_Mandato = False
-            customer.aghr.SEPA_Cta_Corriente_Anterior = ""
-            customer.aghr.SEPA_Estado_Recibos = 0
-            customer.aghr.SEPA_Fecha_Mandato = zSQL.FechaMinima()
-            customer.aghr.SEPA_IBAM_Anterior = ""
-            customer.aghr.SEPA_Notificar_cambio_Banco = False
-            customer.aghr.SEPA_Notificar_Cambio_Cuenta = False
+            customer.CustomerRow.SEPA_BIC = ""
+            customer.CustomerRow.SEPA_Codigo_Mandato = ""
+            customer.CustomerRow.SEPA_Codigo_Pais = ""
+            customer.CustomerRow.SEPA_Comunicar_Ref_Mandato = False
+            customer.CustomerRow.SEPA_Cta_Corriente_Anterior = ""
+            customer.CustomerRow.SEPA_Estado_Recibos = 0
+            customer.CustomerRow.SEPA_Fecha_Mandato = zSQL.FechaMinima()
+            customer.CustomerRow.SEPA_IBAM_Anterior = ""
+            customer.CustomerRow.SEPA_Notificar_cambio_Banco = False
+            customer.CustomerRow.SEPA_Notificar_Cambio_Cuenta = False
 
-            customer.aghr.Aplicar_Tarifa_En_Venta = fatsRow.CampoLogico(65)
+            customer.CustomerRow.Aplicar_Tarifa_En_Venta = fatsRow.CampoLogico(65)
 
-            customer.aghr.Credito = False
-            customer.aghr.Facturar_Desde_Tpv_Que_Hacer = 1
-            customer.aghr.Terminal_Facturar = 1
-            customer.aghr.Pedir_Cobro_Facturar_Tpv = False
+            customer.CustomerRow.Credito = False
+            customer.CustomerRow.Facturar_Desde_Tpv_Que_Hacer = 1
+            customer.CustomerRow.Terminal_Facturar = 1
+            customer.CustomerRow.Pedir_Cobro_Facturar_Tpv = False
 
-            customer.aghr.Fecha_Alta = zSQL.FechaMinima()
-            customer.aghr.Direccion2 = ""
-            customer.aghr.Telefono2 = ""
-            customer.aghr.Fax = ""
-            customer.aghr.Web = ""
-            customer.aghr.Direccion1_Envio = ""
-            customer.aghr.Direccion2_Envio = ""
-            customer.aghr.Codigo_Postal_Envio = ""
-            customer.aghr.Poblacion_Envio = ""
-            customer.aghr.Provincia_Envio = ""
-            customer.aghr.Telefono1_Envio = ""
-            customer.aghr.Telefono2_Envio = ""
-            customer.aghr.Fax_Envio = ""
-            customer.aghr.EMail_Envio = ""
-            customer.aghr.Forma_Envio = ""
-            customer.aghr.Codigo_Agencia_Transporte = 0
-            customer.aghr.Retencion = False
-            customer.aghr.Porcen_Retencion = 0
-            customer.aghr.Num_Copias_Fra = 0
-            customer.aghr.Total_Credito_Disponible = 0
-            customer.aghr.Bloquear_Si_Credito_Superado = False
-            customer.aghr.Inicio_Cta_IBAN = ""
-            customer.aghr.Nombre_Banco = ""
-            customer.aghr.Direccion_Banco = ""
-            customer.aghr.Poblacion_Banco = ""
-            customer.aghr.Telefono_Banco = ""
-            customer.aghr.EMail_Banco = ""
-            customer.aghr.Representante = fatsRow.CampoCodigo(29)
-            customer.aghr.Porcen_Comision = 0
-            customer.aghr.Zona = fatsRow.CampoCodigo(15)
-            customer.aghr.Bloquear_Ventas = False
-            customer.aghr.Motivo_Bloqueo = ""
-            customer.aghr.Fecha_Inicio_Bloqueo = zSQL.FechaMinima()
-            customer.aghr.Fecha_Final_Bloqueo = zSQL.FechaMinima()
-            customer.aghr.Una_Fra_Por_Albaran = False
-            customer.aghr.Minimo_A_Facturar = 0
-            customer.aghr.Fecha_Inicio_Vacaciones1 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Inicio_Vacaciones2 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Inicio_Vacaciones3 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Inicio_Vacaciones4 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Final_Vacaciones1 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Final_Vacaciones2 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Final_Vacaciones3 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Final_Vacaciones4 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Vto_Vacaciones1 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Vto_Vacaciones2 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Vto_Vacaciones3 = zSQL.FechaMinima()
-            customer.aghr.Fecha_Vto_Vacaciones4 = zSQL.FechaMinima()
-            customer.aghr.Dias_Vto_Vacaciones1 = 0
-            customer.aghr.Dias_Vto_Vacaciones2 = 0
-            customer.aghr.Dias_Vto_Vacaciones3 = 0
-            customer.aghr.Dias_Vto_Vacaciones4 = 0
-            customer.aghr.En_Vacaciones_No_Pedidos = False
-            customer.aghr.En_Vacaciones_No_Albaranes = False
-            customer.aghr.En_Vacaciones_No_Facturas = False
-            customer.aghr.Responsable_Trazabilidad = ""
-            customer.aghr.Direccion_Trazabilidad = ""
-            customer.aghr.Codigo_Postal_Trazabilidad = ""
-            customer.aghr.Poblacion_Trazabilidad = ""
-            customer.aghr.Telefono1_Trazabilidad = ""
-            customer.aghr.Telefono2_Trazabilidad = ""
-            customer.aghr.EMail_Trazabilidad = ""
-            customer.aghr.Codigo_Iva = fatsRow.CampoCodigo(28)
-            customer.aghr.Pais = ""
-            customer.aghr.NoEnviar_Documentacion_Email = False
-            customer.aghr.Enviar_Email_Publicidad = False
-            customer.aghr.Persona_QueEfectua_BloqueoVentas = ""
-            customer.aghr.Porcen_Retencion_Comercial = 0
-            customer.aghr.UnaFra_Por_Delegacion = False
-            customer.aghr.UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion = False
+            customer.CustomerRow.Fecha_Alta = zSQL.FechaMinima()
+            customer.CustomerRow.Direccion2 = ""
+            customer.CustomerRow.Telefono2 = ""
+            customer.CustomerRow.Fax = ""
+            customer.CustomerRow.Web = ""
+            customer.CustomerRow.Direccion1_Envio = ""
+            customer.CustomerRow.Direccion2_Envio = ""
+            customer.CustomerRow.Codigo_Postal_Envio = ""
+            customer.CustomerRow.Poblacion_Envio = ""
+            customer.CustomerRow.Provincia_Envio = ""
+            customer.CustomerRow.Telefono1_Envio = ""
+            customer.CustomerRow.Telefono2_Envio = ""
+            customer.CustomerRow.Fax_Envio = ""
+            customer.CustomerRow.EMail_Envio = ""
+            customer.CustomerRow.Forma_Envio = ""
+            customer.CustomerRow.Codigo_Agencia_Transporte = 0
+            customer.CustomerRow.Retencion = False
+            customer.CustomerRow.Porcen_Retencion = 0
+            customer.CustomerRow.Num_Copias_Fra = 0
+            customer.CustomerRow.Total_Credito_Disponible = 0
+            customer.CustomerRow.Bloquear_Si_Credito_Superado = False
+            customer.CustomerRow.Inicio_Cta_IBAN = ""
+            customer.CustomerRow.Nombre_Banco = ""
+            customer.CustomerRow.Direccion_Banco = ""
+            customer.CustomerRow.Poblacion_Banco = ""
+            customer.CustomerRow.Telefono_Banco = ""
+            customer.CustomerRow.EMail_Banco = ""
+            customer.CustomerRow.Representante = fatsRow.CampoCodigo(29)
+            customer.CustomerRow.Porcen_Comision = 0
+            customer.CustomerRow.Zona = fatsRow.CampoCodigo(15)
+            customer.CustomerRow.Bloquear_Ventas = False
+            customer.CustomerRow.Motivo_Bloqueo = ""
+            customer.CustomerRow.Fecha_Inicio_Bloqueo = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Final_Bloqueo = zSQL.FechaMinima()
+            customer.CustomerRow.Una_Fra_Por_Albaran = False
+            customer.CustomerRow.Minimo_A_Facturar = 0
+            customer.CustomerRow.Fecha_Inicio_Vacaciones1 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Inicio_Vacaciones2 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Inicio_Vacaciones3 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Inicio_Vacaciones4 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Final_Vacaciones1 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Final_Vacaciones2 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Final_Vacaciones3 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Final_Vacaciones4 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Vto_Vacaciones1 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Vto_Vacaciones2 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Vto_Vacaciones3 = zSQL.FechaMinima()
+            customer.CustomerRow.Fecha_Vto_Vacaciones4 = zSQL.FechaMinima()
+            customer.CustomerRow.Dias_Vto_Vacaciones1 = 0
+            customer.CustomerRow.Dias_Vto_Vacaciones2 = 0
+            customer.CustomerRow.Dias_Vto_Vacaciones3 = 0
+            customer.CustomerRow.Dias_Vto_Vacaciones4 = 0
+            customer.CustomerRow.En_Vacaciones_No_Pedidos = False
+            customer.CustomerRow.En_Vacaciones_No_Albaranes = False
+            customer.CustomerRow.En_Vacaciones_No_Facturas = False
+            customer.CustomerRow.Responsable_Trazabilidad = ""
+            customer.CustomerRow.Direccion_Trazabilidad = ""
+            customer.CustomerRow.Codigo_Postal_Trazabilidad = ""
+            customer.CustomerRow.Poblacion_Trazabilidad = ""
+            customer.CustomerRow.Telefono1_Trazabilidad = ""
+            customer.CustomerRow.Telefono2_Trazabilidad = ""
+            customer.CustomerRow.EMail_Trazabilidad = ""
+            customer.CustomerRow.Codigo_Iva = fatsRow.CampoCodigo(28)
+            customer.CustomerRow.Pais = ""
+            customer.CustomerRow.NoEnviar_Documentacion_Email = False
+            customer.CustomerRow.Enviar_Email_Publicidad = False
+            customer.CustomerRow.Persona_QueEfectua_BloqueoVentas = ""
+            customer.CustomerRow.Porcen_Retencion_Comercial = 0
+            customer.CustomerRow.UnaFra_Por_Delegacion = False
+            customer.CustomerRow.UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion = False
             ' This uses the same condition as the generic type creation above, so the two branches
             ' must stay in step.
             If AppConfiguration.aboe() Then
-                customer.aghr.Tipo_Cliente = fatsRow.CampoCodigo(53)
+                customer.CustomerRow.Tipo_Cliente = fatsRow.CampoCodigo(53)
             Else
-                customer.aghr.Tipo_Cliente = clientTypeCode
+                customer.CustomerRow.Tipo_Cliente = clientTypeCode
             End If
-            customer.aghr.RiesgoEnEmpresaDeCredito = 0
-            customer.aghr.Tpv_QueTarifaAplicar = fatsRow.CampoDecimal(22, 1)
-            customer.aghr.Aplicar_Ofertas_En_TPV = False
-            customer.aghr.Cliente_Modificado = True
-            customer.aghr.Serie_Venta_Tpv = ""
-            customer.aghr.Serie_Venta_Tpv2 = ""
-            customer.aghr.Serie_Venta_Tpv3 = ""
-            customer.aghr.Opcion_Documentos_Tpv = 3
-            customer.aghr.Tipo_Remesa = remittanceTypeCode
-            customer.aghr.Tarifa_Cliente = fatsRow.CampoDecimal(22, 1)
+            customer.CustomerRow.RiesgoEnEmpresaDeCredito = 0
+            customer.CustomerRow.Tpv_QueTarifaAplicar = fatsRow.CampoDecimal(22, 1)
+            customer.CustomerRow.Aplicar_Ofertas_En_TPV = False
+            customer.CustomerRow.Cliente_Modificado = True
+            customer.CustomerRow.Serie_Venta_Tpv = ""
+            customer.CustomerRow.Serie_Venta_Tpv2 = ""
+            customer.CustomerRow.Serie_Venta_Tpv3 = ""
+            customer.CustomerRow.Opcion_Documentos_Tpv = 3
+            customer.CustomerRow.Tipo_Remesa = remittanceTypeCode
+            customer.CustomerRow.Tarifa_Cliente = fatsRow.CampoDecimal(22, 1)
             ' This reads Codigo as it stands after Nuevo on this record, so the line must stay
             ' after the Nuevo call.
-            customer.aghr.ClienteDePago_EnTicketsPendientes = customer.aghr.Codigo
-            customer.aghr.Fecha_Nacimiento = fatsRow.CampoFecha(50)
+            customer.CustomerRow.ClienteDePago_EnTicketsPendientes = customer.CustomerRow.Codigo
+            customer.CustomerRow.Fecha_Nacimiento = fatsRow.CampoFecha(50)
 
             ' Only an exact "H" maps to 1. Any other value, including an empty one, maps to 2.
             If fatsRow.CampoString(51) = "H" Then
-                customer.aghr.Hombre_Mujer = 1
+                customer.CustomerRow.Hombre_Mujer = 1
             Else
-                customer.aghr.Hombre_Mujer = 2
+                customer.CustomerRow.Hombre_Mujer = 2
             End If
 
-            customer.aghr.Recordatorio_Fecha1 = fatsRow.CampoFecha(54)
-            customer.aghr.Recordatorio_Fecha2 = fatsRow.CampoFecha(56)
-            customer.aghr.Recordatorio_Fecha3 = fatsRow.CampoFecha(58)
+            customer.CustomerRow.Recordatorio_Fecha1 = fatsRow.CampoFecha(54)
+            customer.CustomerRow.Recordatorio_Fecha2 = fatsRow.CampoFecha(56)
+            customer.CustomerRow.Recordatorio_Fecha3 = fatsRow.CampoFecha(58)
 
-            customer.aghr.Recordatorio_Descripcion1 = fatsRow.CampoString(55)
-            customer.aghr.Recordatorio_Descripcion2 = fatsRow.CampoString(57)
-            customer.aghr.Recordatorio_Descripcion3 = fatsRow.CampoString(59)
+            customer.CustomerRow.Recordatorio_Descripcion1 = fatsRow.CampoString(55)
+            customer.CustomerRow.Recordatorio_Descripcion2 = fatsRow.CampoString(57)
+            customer.CustomerRow.Recordatorio_Descripcion3 = fatsRow.CampoString(59)
 
-            customer.aghr.Recordatorio_Dia1 = 0
-            customer.aghr.Recordatorio_Dia2 = 0
-            customer.aghr.Recordatorio_Dia3 = 0
-            customer.aghr.Recordatorio_DescDia1 = ""
-            customer.aghr.Recordatorio_DescDia2 = ""
-            customer.aghr.Recordatorio_DescDia3 = ""
-            customer.aghr.Recordatorio_DiaMes1 = 0
-            customer.aghr.Recordatorio_DiaMes2 = 0
-            customer.aghr.Recordatorio_DiaMes3 = 0
-            customer.aghr.Recordatorio_DiaMes4 = 0
-            customer.aghr.Recordatorio_DiaMes5 = 0
-            customer.aghr.Recordatorio_DiaMes6 = 0
-            customer.aghr.Recordatorio_DescDiaMes1 = ""
-            customer.aghr.Recordatorio_DescDiaMes2 = ""
-            customer.aghr.Recordatorio_DescDiaMes3 = ""
+            customer.CustomerRow.Recordatorio_Dia1 = 0
+            customer.CustomerRow.Recordatorio_Dia2 = 0
+            customer.CustomerRow.Recordatorio_Dia3 = 0
+            customer.CustomerRow.Recordatorio_DescDia1 = ""
+            customer.CustomerRow.Recordatorio_DescDia2 = ""
+            customer.CustomerRow.Recordatorio_DescDia3 = ""
+            customer.CustomerRow.Recordatorio_DiaMes1 = 0
+            customer.CustomerRow.Recordatorio_DiaMes2 = 0
+            customer.CustomerRow.Recordatorio_DiaMes3 = 0
+            customer.CustomerRow.Recordatorio_DiaMes4 = 0
+            customer.CustomerRow.Recordatorio_DiaMes5 = 0
+            customer.CustomerRow.Recordatorio_DiaMes6 = 0
+            customer.CustomerRow.Recordatorio_DescDiaMes1 = ""
+            customer.CustomerRow.Recordatorio_DescDiaMes2 = ""
+            customer.CustomerRow.Recordatorio_DescDiaMes3 = ""
 
-            customer.aghr.Ficha_Entrada1 = fatsRow.CampoCodigo(60)
-            customer.aghr.Ficha_Entrada2 = fatsRow.CampoCodigo(61)
-            customer.aghr.Ficha_Entrada3 = fatsRow.CampoCodigo(62)
-            customer.aghr.Ficha_Entrada4 = fatsRow.CampoCodigo(63)
-            customer.aghr.Ficha_Entrada5 = fatsRow.CampoCodigo(64)
+            customer.CustomerRow.Ficha_Entrada1 = fatsRow.CampoCodigo(60)
+            customer.CustomerRow.Ficha_Entrada2 = fatsRow.CampoCodigo(61)
+            customer.CustomerRow.Ficha_Entrada3 = fatsRow.CampoCodigo(62)
+            customer.CustomerRow.Ficha_Entrada4 = fatsRow.CampoCodigo(63)
+            customer.CustomerRow.Ficha_Entrada5 = fatsRow.CampoCodigo(64)
 
-            customer.aghr.AvisosEnAlbaranes = ""
-            customer.aghr.Cuenta_PGC = ""
-            customer.aghr.Emitir_Fra_Por_Empleado = False
-            customer.aghr.Deshabilitar_Sin_Empleado = False
-            customer.aghr.Imp_Pendiente_Cobrar = 0
-            customer.aghr.Imp_Pendiente_Facturar = 0
-            customer.aghr.Importe_Cobrado_Albaranes = 0
-            customer.aghr.Total_Credito_Pendiente = 0
-            customer.aghr.Imp_Max_Credito = 0
-            customer.aghr.Avisar_Credito_Superado = 0
-            customer.aghr.No_Pend_Si_Credito_Superado = 0
-            customer.aghr.Puntos_Fusion = 0
-            customer.aghr.Fecha_Fusion = zSQL.FechaMinima()
-            customer.aghr.Codigo_Calle_SDO = 0
-            customer.aghr.Numero_SDO = ""
-            customer.aghr.Codigo_Calle_Envio_SDO = 0
-            customer.aghr.Direccion_Envio_SDO = ""
-            customer.aghr.Numero_Envio_SDO = ""
-            customer.aghr.Codigo_Postal_Envio_SDO = ""
-            customer.aghr.Poblacion_Envio_SDO = ""
-            customer.aghr.Tel_Fijo_Envio_SDO = ""
-            customer.aghr.Tel_Movil_Envio_SDO = ""
-            customer.aghr.Nota_Ultimo_Pedido1_SDO = ""
-            customer.aghr.Nota_Ultimo_Pedido2_SDO = ""
-            customer.aghr.Nota_Ultimo_Pedido3_SDO = ""
-            customer.aghr.Nota_Ultimo_Pedido4_SDO = ""
-            customer.aghr.Entrega_Cliente_SDO = 0
-            customer.aghr.Tipo_Ultimo_Consumo_SDO = 0
-            customer.aghr.Numero_Ultimo_Consumo_SDO = 0
-            customer.aghr.Terminal_Ultimo_Consumo_SDO = 0
-            customer.aghr.Serie_Ultimo_Consumo_SDO = ""
-            customer.aghr.Fecha_Ultimo_Consumo_SDO = zSQL.FechaMinima()
-            customer.aghr.Importe_Ultimo_Consumo_SDO = 0
-            customer.aghr.Total_Ventas_Mes_SDO = 0
-            customer.aghr.Numero_Ventas_Mes_SDO = 0
-            customer.aghr.Mes_Ventas_SDO = 0
-            customer.aghr.Total_ventas_Anyo_SDO = 0
-            customer.aghr.Numero_Ventas_Anyo_SDO = 0
-            customer.aghr.Anyo_Ventas_SDO = 0
-            customer.aghr.Total_Ventas_SDO = 0
-            customer.aghr.Numero_Ventas_SDO = 0
-            customer.aghr.Fecha_CaducidadTarjeta = zSQL.FechaMinima()
-            customer.aghr.BloquearCargaTarjetaPrepago_EnVending = 0
-            customer.aghr.SubTarjeta_Activa = 0
-            customer.aghr.Cliente_Inactivo = False
-            customer.aghr.Motivo_Cliente_Inactivo = ""
-            customer.aghr.Codigo_Pulsera = ""
-            customer.aghr.Numero_Identificacion_Local_TarjetasPrepago = ""
-            customer.aghr.CodigoAlternativoCliente = ""
-            customer.aghr.CodigoPaisResidencia_Cliente = 0
+            customer.CustomerRow.AvisosEnAlbaranes = ""
+            customer.CustomerRow.Cuenta_PGC = ""
+            customer.CustomerRow.Emitir_Fra_Por_Empleado = False
+            customer.CustomerRow.Deshabilitar_Sin_Empleado = False
+            customer.CustomerRow.Imp_Pendiente_Cobrar = 0
+            customer.CustomerRow.Imp_Pendiente_Facturar = 0
+            customer.CustomerRow.Importe_Cobrado_Albaranes = 0
+            customer.CustomerRow.Total_Credito_Pendiente = 0
+            customer.CustomerRow.Imp_Max_Credito = 0
+            customer.CustomerRow.Avisar_Credito_Superado = 0
+            customer.CustomerRow.No_Pend_Si_Credito_Superado = 0
+            customer.CustomerRow.Puntos_Fusion = 0
+            customer.CustomerRow.Fecha_Fusion = zSQL.FechaMinima()
+            customer.CustomerRow.Codigo_Calle_SDO = 0
+            customer.CustomerRow.Numero_SDO = ""
+            customer.CustomerRow.Codigo_Calle_Envio_SDO = 0
+            customer.CustomerRow.Direccion_Envio_SDO = ""
+            customer.CustomerRow.Numero_Envio_SDO = ""
+            customer.CustomerRow.Codigo_Postal_Envio_SDO = ""
+            customer.CustomerRow.Poblacion_Envio_SDO = ""
+            customer.CustomerRow.Tel_Fijo_Envio_SDO = ""
+            customer.CustomerRow.Tel_Movil_Envio_SDO = ""
+            customer.CustomerRow.Nota_Ultimo_Pedido1_SDO = ""
+            customer.CustomerRow.Nota_Ultimo_Pedido2_SDO = ""
+            customer.CustomerRow.Nota_Ultimo_Pedido3_SDO = ""
+            customer.CustomerRow.Nota_Ultimo_Pedido4_SDO = ""
+            customer.CustomerRow.Entrega_Cliente_SDO = 0
+            customer.CustomerRow.Tipo_Ultimo_Consumo_SDO = 0
+            customer.CustomerRow.Numero_Ultimo_Consumo_SDO = 0
+            customer.CustomerRow.Terminal_Ultimo_Consumo_SDO = 0
+            customer.CustomerRow.Serie_Ultimo_Consumo_SDO = ""
+            customer.CustomerRow.Fecha_Ultimo_Consumo_SDO = zSQL.FechaMinima()
+            customer.CustomerRow.Importe_Ultimo_Consumo_SDO = 0
+            customer.CustomerRow.Total_Ventas_Mes_SDO = 0
+            customer.CustomerRow.Numero_Ventas_Mes_SDO = 0
+            customer.CustomerRow.Mes_Ventas_SDO = 0
+            customer.CustomerRow.Total_ventas_Anyo_SDO = 0
+            customer.CustomerRow.Numero_Ventas_Anyo_SDO = 0
+            customer.CustomerRow.Anyo_Ventas_SDO = 0
+            customer.CustomerRow.Total_Ventas_SDO = 0
+            customer.CustomerRow.Numero_Ventas_SDO = 0
+            customer.CustomerRow.Fecha_CaducidadTarjeta = zSQL.FechaMinima()
+            customer.CustomerRow.BloquearCargaTarjetaPrepago_EnVending = 0
+            customer.CustomerRow.SubTarjeta_Activa = 0
+            customer.CustomerRow.Cliente_Inactivo = False
+            customer.CustomerRow.Motivo_Cliente_Inactivo = ""
+            customer.CustomerRow.Codigo_Pulsera = ""
+            customer.CustomerRow.Numero_Identificacion_Local_TarjetasPrepago = ""
+            customer.CustomerRow.CodigoAlternativoCliente = ""
+            customer.CustomerRow.CodigoPaisResidencia_Cliente = 0
 
             ' Retries the save until it succeeds. Each failed pass swaps rejected references for
             ' fallback codes and logs the original value. A Nif error or an unhandled column skips
             ' this record and moves on to the next one.
             While Not customer.Grabar(False, True, True, True)
-                Dim dataErrors As DataColumn() = customer.aghr.GetColumnsInError
+                Dim dataErrors As DataColumn() = customer.CustomerRow.GetColumnsInError
 
                 ' A failure with no column in error cannot be repaired here. It aborts the whole
                 ' import, and customers saved before this record stay saved.
@@ -320,24 +320,24 @@ Partial Public Class ArticleImporter
                         Case "Forma_Pago"
                             ' The log reports the original code from field 23, not the substituted
                             ' 99.
-                            customer.aghr.Forma_Pago = 99
+                            customer.CustomerRow.Forma_Pago = 99
                             AddLog("F. Pago " & fatsRow.CampoDecimal(23, 1) & " inexistente. Se asignará F. Pago 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Terminal_Facturar"
                             ' Terminal_Facturar is always set to 1 above. The code from field 85
                             ' appears only in this log text.
-                            customer.aghr.Terminal_Facturar = 0
+                            customer.CustomerRow.Terminal_Facturar = 0
                             AddLog("Terminal " & fatsRow.CampoCodigo(85) & " inexistente. Se asignará Terminal 0 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Representante"
-                            customer.aghr.Representante = 99
+                            customer.CustomerRow.Representante = 99
                             AddLog("Representante " & fatsRow.CampoCodigo(29) & " inexistente. Se asignará representante 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Zona"
-                            customer.aghr.Zona = 99
+                            customer.CustomerRow.Zona = 99
                             AddLog("Zona " & fatsRow.CampoCodigo(15) & " inexistente. Se asignará Zona 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Codigo_Iva"
-                            customer.aghr.Codigo_Iva = 99
+                            customer.CustomerRow.Codigo_Iva = 99
                             AddLog("Iva " & fatsRow.CampoCodigo(28) & " inexistente. Se asignará Iva 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Tipo_Cliente"
-                            customer.aghr.Tipo_Cliente = 99
+                            customer.CustomerRow.Tipo_Cliente = 99
                             AddLog("Tipo Cliente Pel. " & fatsRow.CampoCodigo(53) & " inexistente. Se asignará Tipo Cliente 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Nif"
                             ' The same message is written at both log levels 2 and 1.
@@ -348,15 +348,15 @@ Partial Public Class ArticleImporter
                             Exit While
                         ' Invalid Ficha_Entrada references are cleared to 0 without a log entry.
                         Case "Ficha_Entrada1"
-                            customer.aghr.Ficha_Entrada1 = 0
+                            customer.CustomerRow.Ficha_Entrada1 = 0
                         Case "Ficha_Entrada2"
-                            customer.aghr.Ficha_Entrada2 = 0
+                            customer.CustomerRow.Ficha_Entrada2 = 0
                         Case "Ficha_Entrada3"
-                            customer.aghr.Ficha_Entrada3 = 0
+                            customer.CustomerRow.Ficha_Entrada3 = 0
                         Case "Ficha_Entrada4"
-                            customer.aghr.Ficha_Entrada4 = 0
+                            customer.CustomerRow.Ficha_Entrada4 = 0
                         Case "Ficha_Entrada5"
-                            customer.aghr.Ficha_Entrada5 = 0
+                            customer.CustomerRow.Ficha_Entrada5 = 0
                         ' Any column without its own case here drops the record, just as an
                         ' invalid Nif does.
                         Case Else

@@ -68,105 +68,105 @@ Partial Public Class ArticleImporter
 
                 terminal.Nuevo(Pp.CampoCodigo(1, 0))
 
-                terminal.MainRow.Descripcion = Pp.CampoString(2, 0)
-                terminal.MainRow.Codigo_Local = Pp.CampoCodigo(137, 0)
-                terminal.MainRow.Almacen_Salida = Pp.CampoCodigo(138, 0)
-                terminal.MainRow.Impresora_Comprobante_Tic_Aparc = Pp.CampoCodigo(83, 0)
-                terminal.MainRow.Forma_Pago1 = Pp.CampoCodigo(90, 0)
-                terminal.MainRow.Forma_Pago2 = Pp.CampoCodigo(91, 0)
-                terminal.MainRow.Forma_Pago3 = Pp.CampoCodigo(92, 0)
-                terminal.MainRow.Forma_Pago4 = Pp.CampoCodigo(93, 0)
-                terminal.MainRow.Forma_Pago5 = Pp.CampoCodigo(94, 0)
-                terminal.MainRow.Forma_Pago6 = Pp.CampoCodigo(95, 0)
-                terminal.MainRow.Forma_Pago7 = Pp.CampoCodigo(96, 0)
-                terminal.MainRow.Forma_Pago8 = Pp.CampoCodigo(97, 0)
-                terminal.MainRow.Forma_Pago9 = Pp.CampoCodigo(98, 0)
-                terminal.MainRow.Forma_Pago10 = Pp.CampoCodigo(99, 0)
-                terminal.MainRow.Impresora_Cajon = Pp.CampoCodigo(86, 0)
-                terminal.MainRow.Impresora_Informes = Pp.CampoCodigo(87, 0)
-                terminal.MainRow.Impresora_Display = Pp.CampoCodigo(88, 0)
-                terminal.MainRow.Descuento = Pp.CampoDecimal(123, 0)
-                terminal.MainRow.Tipo_Precio_Personal = Pp.CampoDecimal(125, 0)
-                terminal.MainRow.Camarero_Defecto = Pp.CampoCodigo(151, 0)
-                terminal.MainRow.Salon_Defecto = Pp.CampoCodigo(153, 0)
-                terminal.MainRow.Salon_Utilizable1 = 0
-                terminal.MainRow.Salon_Utilizable2 = 0
-                terminal.MainRow.Salon_Utilizable3 = 0
-                terminal.MainRow.Salon_Utilizable4 = 0
-                terminal.MainRow.Salon_Utilizable5 = 0
-                terminal.MainRow.Trabajar_ConTodosLosSalones = True
-                terminal.MainRow.MaxiPantalla_Defecto = 0
-                terminal.MainRow.Desactivar_Combinado_Auto = Pp.CampoLogico(12)
-                terminal.MainRow.NoDesactivar_Combinado_AL_Cerrar_Ticket = False
-                terminal.MainRow.Visualizar_Camarero_Comanda = False
-                terminal.MainRow.Visualizar_Nivel_Comandas = False
-                terminal.MainRow.CamarerosTerminal_CamarerosGeneral = 2
-                terminal.MainRow.TipoOrdenacion_Empleados = 1
+                terminal.DatosTerminal.Descripcion = Pp.CampoString(2, 0)
+                terminal.DatosTerminal.Codigo_Local = Pp.CampoCodigo(137, 0)
+                terminal.DatosTerminal.Almacen_Salida = Pp.CampoCodigo(138, 0)
+                terminal.DatosTerminal.Impresora_Comprobante_Tic_Aparc = Pp.CampoCodigo(83, 0)
+                terminal.DatosTerminal.Forma_Pago1 = Pp.CampoCodigo(90, 0)
+                terminal.DatosTerminal.Forma_Pago2 = Pp.CampoCodigo(91, 0)
+                terminal.DatosTerminal.Forma_Pago3 = Pp.CampoCodigo(92, 0)
+                terminal.DatosTerminal.Forma_Pago4 = Pp.CampoCodigo(93, 0)
+                terminal.DatosTerminal.Forma_Pago5 = Pp.CampoCodigo(94, 0)
+                terminal.DatosTerminal.Forma_Pago6 = Pp.CampoCodigo(95, 0)
+                terminal.DatosTerminal.Forma_Pago7 = Pp.CampoCodigo(96, 0)
+                terminal.DatosTerminal.Forma_Pago8 = Pp.CampoCodigo(97, 0)
+                terminal.DatosTerminal.Forma_Pago9 = Pp.CampoCodigo(98, 0)
+                terminal.DatosTerminal.Forma_Pago10 = Pp.CampoCodigo(99, 0)
+                terminal.DatosTerminal.Impresora_Cajon = Pp.CampoCodigo(86, 0)
+                terminal.DatosTerminal.Impresora_Informes = Pp.CampoCodigo(87, 0)
+                terminal.DatosTerminal.Impresora_Display = Pp.CampoCodigo(88, 0)
+                terminal.DatosTerminal.Descuento = Pp.CampoDecimal(123, 0)
+                terminal.DatosTerminal.Tipo_Precio_Personal = Pp.CampoDecimal(125, 0)
+                terminal.DatosTerminal.Camarero_Defecto = Pp.CampoCodigo(151, 0)
+                terminal.DatosTerminal.Salon_Defecto = Pp.CampoCodigo(153, 0)
+                terminal.DatosTerminal.Salon_Utilizable1 = 0
+                terminal.DatosTerminal.Salon_Utilizable2 = 0
+                terminal.DatosTerminal.Salon_Utilizable3 = 0
+                terminal.DatosTerminal.Salon_Utilizable4 = 0
+                terminal.DatosTerminal.Salon_Utilizable5 = 0
+                terminal.DatosTerminal.Trabajar_ConTodosLosSalones = True
+                terminal.DatosTerminal.MaxiPantalla_Defecto = 0
+                terminal.DatosTerminal.Desactivar_Combinado_Auto = Pp.CampoLogico(12)
+                terminal.DatosTerminal.NoDesactivar_Combinado_AL_Cerrar_Ticket = False
+                terminal.DatosTerminal.Visualizar_Camarero_Comanda = False
+                terminal.DatosTerminal.Visualizar_Nivel_Comandas = False
+                terminal.DatosTerminal.CamarerosTerminal_CamarerosGeneral = 2
+                terminal.DatosTerminal.TipoOrdenacion_Empleados = 1
 
                 ' When flag 121 is off, the source value is shifted up by one, so 0 becomes 2 and
                 ' 1 becomes 3. Value 1 is kept for when flag 121 is on.
                 If Pp.CampoLogico(121) Then
-                    terminal.MainRow.Sistema_Acsesos = 1
+                    terminal.DatosTerminal.Sistema_Acsesos = 1
                 Else
-                    terminal.MainRow.Sistema_Acsesos = Pp.CampoDecimal(145, 0) + 1
+                    terminal.DatosTerminal.Sistema_Acsesos = Pp.CampoDecimal(145, 0) + 1
                 End If
 
                 ' The mapping is inverted on purpose: flag on gives 2 and flag off gives 1.
                 If Pp.CampoLogico(116) Then
-                    terminal.MainRow.Pago_Directo = 2
+                    terminal.DatosTerminal.Pago_Directo = 2
                 Else
-                    terminal.MainRow.Pago_Directo = 1
+                    terminal.DatosTerminal.Pago_Directo = 1
                 End If
 
                 ' The terminal code is padded to three digits before the lookup, so 7 becomes
                 ' "007". The entries in codigosPerfil must use that same format to match.
-                If codigosPerfil.Contains(terminal.MainRow.Codigo.ToString("000")) Then
-                    terminal.MainRow.Perfil_Plus = terminal.MainRow.Codigo
+                If codigosPerfil.Contains(terminal.DatosTerminal.Codigo.ToString("000")) Then
+                    terminal.DatosTerminal.Perfil_Plus = terminal.DatosTerminal.Codigo
                 Else
-                    terminal.MainRow.Perfil_Plus = 0
+                    terminal.DatosTerminal.Perfil_Plus = 0
                 End If
 
-                terminal.MainRow.Imp_Aviso_Caja1 = 0
-                terminal.MainRow.Imp_Aviso_Caja2 = 0
-                terminal.MainRow.Imp_Aviso_Caja3 = 0
-                terminal.MainRow.Pedir_Comensales = Pp.CampoLogico(120)
-                terminal.MainRow.Obligatorio_EntrarComensales = False
+                terminal.DatosTerminal.Imp_Aviso_Caja1 = 0
+                terminal.DatosTerminal.Imp_Aviso_Caja2 = 0
+                terminal.DatosTerminal.Imp_Aviso_Caja3 = 0
+                terminal.DatosTerminal.Pedir_Comensales = Pp.CampoLogico(120)
+                terminal.DatosTerminal.Obligatorio_EntrarComensales = False
 
                 ' The source codes swap meaning: 1 becomes 2 and 2 becomes 1. Any other value,
                 ' including 0, also becomes 2.
                 Select Case Pp.CampoDecimal(165, 0)
                     Case 1
-                        terminal.MainRow.Cantidad_Sola = 2
+                        terminal.DatosTerminal.Cantidad_Sola = 2
                     Case 2
-                        terminal.MainRow.Cantidad_Sola = 1
+                        terminal.DatosTerminal.Cantidad_Sola = 1
                     Case Else
-                        terminal.MainRow.Cantidad_Sola = 2
+                        terminal.DatosTerminal.Cantidad_Sola = 2
                 End Select
 
-                terminal.MainRow.Imprimir_Comprobante_Aparcar = Pp.CampoLogico(148)
-                terminal.MainRow.Aparca_Tic_Empleado = False
-                terminal.MainRow.Coment_Tic_Aparcados = False
-                terminal.MainRow.Activar_Menus_Auto = False
-                terminal.MainRow.Activar_FastFood_Auto = False
-                terminal.MainRow.Enviar_Recaudacion_Cierre_Dia = 0
-                terminal.MainRow.Enviar_Recaudacion_PorEmail_AlCierre = 0
-                terminal.MainRow.Exportar_Datos_Cierre_Dia = False
+                terminal.DatosTerminal.Imprimir_Comprobante_Aparcar = Pp.CampoLogico(148)
+                terminal.DatosTerminal.Aparca_Tic_Empleado = False
+                terminal.DatosTerminal.Coment_Tic_Aparcados = False
+                terminal.DatosTerminal.Activar_Menus_Auto = False
+                terminal.DatosTerminal.Activar_FastFood_Auto = False
+                terminal.DatosTerminal.Enviar_Recaudacion_Cierre_Dia = 0
+                terminal.DatosTerminal.Enviar_Recaudacion_PorEmail_AlCierre = 0
+                terminal.DatosTerminal.Exportar_Datos_Cierre_Dia = False
                 ' These values come from the general parameters row, so every terminal gets the
                 ' same text and repetition limit.
-                terminal.MainRow.Comentario_Repeticiones_TicFac = Pg.CampoString(55, 0)
-                terminal.MainRow.Numero_Max_Repeticiones_TicFac = Pg.CampoDecimal(24, 0)
-                terminal.MainRow.Numero_Max_Repeticiones_Justificantes = 3
-                terminal.MainRow.Texto_Emision_Comprobante = Pg.CampoString(56, 0)
-                terminal.MainRow.Texto_Display_Linea_Inicial1 = ""
-                terminal.MainRow.Texto_Display_Linea_Inicial2 = ""
-                terminal.MainRow.Texto_Display_Cortesia_Linea1 = ""
-                terminal.MainRow.Texto_Display_Cortesia_Linea2 = ""
-                terminal.MainRow.Texto_Display_Linea_Final1 = ""
-                terminal.MainRow.Texto_Display_Linea_Final2 = ""
-                terminal.MainRow.Tiempo_Display_Mensaje_Cortesia = CapaUtil.zSQL.FechaMinima()
-                terminal.MainRow.Activar_Fondo_Espera = Pp.CampoLogico(24)
-                terminal.MainRow.Fondo_Espera_Salon_Imagen = Pp.CampoDecimal(21, 0)
-                terminal.MainRow.Fondo_Espera_Tiempo_Activacion = Pp.CampoMMSS(22)
+                terminal.DatosTerminal.Comentario_Repeticiones_TicFac = Pg.CampoString(55, 0)
+                terminal.DatosTerminal.Numero_Max_Repeticiones_TicFac = Pg.CampoDecimal(24, 0)
+                terminal.DatosTerminal.Numero_Max_Repeticiones_Justificantes = 3
+                terminal.DatosTerminal.Texto_Emision_Comprobante = Pg.CampoString(56, 0)
+                terminal.DatosTerminal.Texto_Display_Linea_Inicial1 = ""
+                terminal.DatosTerminal.Texto_Display_Linea_Inicial2 = ""
+                terminal.DatosTerminal.Texto_Display_Cortesia_Linea1 = ""
+                terminal.DatosTerminal.Texto_Display_Cortesia_Linea2 = ""
+                terminal.DatosTerminal.Texto_Display_Linea_Final1 = ""
+                terminal.DatosTerminal.Texto_Display_Linea_Final2 = ""
+                terminal.DatosTerminal.Tiempo_Display_Mensaje_Cortesia = CapaUtil.zSQL.FechaMinima()
+                terminal.DatosTerminal.Activar_Fondo_Espera = Pp.CampoLogico(24)
+                terminal.DatosTerminal.Fondo_Espera_Salon_Imagen = Pp.CampoDecimal(21, 0)
+                terminal.DatosTerminal.Fondo_Espera_Tiempo_Activacion = Pp.CampoMMSS(22)
 
                 ' Any exception while reading the image name leaves the path empty instead of
                 ' stopping the terminal. A non-empty name gets the "@\" prefix, for example
@@ -180,35 +180,35 @@ Partial Public Class ArticleImporter
                     rutaImagen = ""
                 End Try
 
-                terminal.MainRow.Fondo_Espera_Ruta_Imagen = rutaImagen
-                terminal.MainRow.Tiempo_Bloqueo_Automatico = CapaUtil.zSQL.FechaMinima()
-                terminal.MainRow.Password_Bloqueo = "0000"
-                terminal.MainRow.Activar_Segunda_Pantalla = False
-                terminal.MainRow.Codigo_Segunda_Pantalla = 0
-                terminal.MainRow.Imprimir_Ticket = Pp.CampoLogico(113)
-                terminal.MainRow.Impresora_Auxiliar = Pp.CampoLogico(114)
-                terminal.MainRow.Impresion_Cocina_En_Todas_Las_Impresoras = Pp.CampoLogico(140)
-                terminal.MainRow.Destacar_Articulos_En_Cocina = Pp.CampoLogico(141)
-                terminal.MainRow.Recuperar_Empleado_Ultima_Linea = Pp.CampoLogico(27)
-                terminal.MainRow.Control_Empleados = False
-                terminal.MainRow.Entrada_Deposito = Pp.CampoLogico(11)
-                terminal.MainRow.Empleado_Grafico = False
-                terminal.MainRow.No_Cerrar_Turno_Si_Mesa_Con_Saldo = Pp.CampoLogico(146)
-                terminal.MainRow.Informes_Nombre_Empresa = ""
-                terminal.MainRow.Informes_Direccion = ""
-                terminal.MainRow.Informes_Poblacion = ""
-                terminal.MainRow.Informes_Nif = ""
-                terminal.MainRow.Actualizar_Almacen_En_Cierre = Pg.CampoLogico(36)
-                terminal.MainRow.Apagar_Ordenador = Pg.CampoDecimal(75, 0)
-                terminal.MainRow.Enviar_Datos_Por_Red_AlCierre = False
-                terminal.MainRow.Enviar_Datos_Comunicaciones_Cierre = False
-                terminal.MainRow.Informes_Codigo_Desc = Pp.CampoDecimal(119, 0)
-                terminal.MainRow.Hora_Informes = Pp.CampoLogico(26)
-                terminal.MainRow.Numeracion_Informes = 0
-                terminal.MainRow.Tipo_Precio_Entradas = Pp.CampoDecimal(14, 0)
-                terminal.MainRow.Tipo_Agrupacion = 1
-                terminal.MainRow.Tipo_Precio_SDO = 1
-                terminal.MainRow.Forma_Pago_Directo_Tarjeta = 0
+                terminal.DatosTerminal.Fondo_Espera_Ruta_Imagen = rutaImagen
+                terminal.DatosTerminal.Tiempo_Bloqueo_Automatico = CapaUtil.zSQL.FechaMinima()
+                terminal.DatosTerminal.Password_Bloqueo = "0000"
+                terminal.DatosTerminal.Activar_Segunda_Pantalla = False
+                terminal.DatosTerminal.Codigo_Segunda_Pantalla = 0
+                terminal.DatosTerminal.Imprimir_Ticket = Pp.CampoLogico(113)
+                terminal.DatosTerminal.Impresora_Auxiliar = Pp.CampoLogico(114)
+                terminal.DatosTerminal.Impresion_Cocina_En_Todas_Las_Impresoras = Pp.CampoLogico(140)
+                terminal.DatosTerminal.Destacar_Articulos_En_Cocina = Pp.CampoLogico(141)
+                terminal.DatosTerminal.Recuperar_Empleado_Ultima_Linea = Pp.CampoLogico(27)
+                terminal.DatosTerminal.Control_Empleados = False
+                terminal.DatosTerminal.Entrada_Deposito = Pp.CampoLogico(11)
+                terminal.DatosTerminal.Empleado_Grafico = False
+                terminal.DatosTerminal.No_Cerrar_Turno_Si_Mesa_Con_Saldo = Pp.CampoLogico(146)
+                terminal.DatosTerminal.Informes_Nombre_Empresa = ""
+                terminal.DatosTerminal.Informes_Direccion = ""
+                terminal.DatosTerminal.Informes_Poblacion = ""
+                terminal.DatosTerminal.Informes_Nif = ""
+                terminal.DatosTerminal.Actualizar_Almacen_En_Cierre = Pg.CampoLogico(36)
+                terminal.DatosTerminal.Apagar_Ordenador = Pg.CampoDecimal(75, 0)
+                terminal.DatosTerminal.Enviar_Datos_Por_Red_AlCierre = False
+                terminal.DatosTerminal.Enviar_Datos_Comunicaciones_Cierre = False
+                terminal.DatosTerminal.Informes_Codigo_Desc = Pp.CampoDecimal(119, 0)
+                terminal.DatosTerminal.Hora_Informes = Pp.CampoLogico(26)
+                terminal.DatosTerminal.Numeracion_Informes = 0
+                terminal.DatosTerminal.Tipo_Precio_Entradas = Pp.CampoDecimal(14, 0)
+                terminal.DatosTerminal.Tipo_Agrupacion = 1
+                terminal.DatosTerminal.Tipo_Precio_SDO = 1
+                terminal.DatosTerminal.Forma_Pago_Directo_Tarjeta = 0
 
                 'Precios de barra por turno
                 contador = 0
@@ -240,125 +240,125 @@ Partial Public Class ArticleImporter
                     End If
                 Next
 
-                terminal.MainRow.Codigo_Comunicaciones = 0
-                terminal.MainRow.Codigo_TerminalComunicaciones = 0
-                terminal.MainRow.Direccion_Mail_Propio = ""
-                terminal.MainRow.Diseno_Comprobante_Tic_Aparc = "TIBMAT040.DIS"
-                terminal.MainRow.Mejor_Precio_Cliente = False
-                terminal.MainRow.No_Permitir_Cambio_Empleado_Por_Operacion = False
-                terminal.MainRow.No_Cerrar_Turno_Si_Tickets_Aparcados = False
-                terminal.MainRow.Activar_HoraFeliz = False
-                terminal.MainRow.Activar_Diseno_Barra = False
-                terminal.MainRow.Diseno_Barra = ""
-                terminal.MainRow.Utilizar_Conf_ImpAux_DeBarra_Para_SalonesHandy = False
-                terminal.MainRow.Utilizar_Conf_ImpAux_DeSalones_Para_Handys = True
-                terminal.MainRow.AlRecuperar_TicAparcado = 1
-                terminal.MainRow.Referencia_TicAparcado = 0
-                terminal.MainRow.Codigo_Plantilla_Red = 0
-                terminal.MainRow.Codigo_Plantilla_Com = 0
-                terminal.MainRow.No_Enviar_Roturas_Generar_Fichero = False
-                terminal.MainRow.Con_Suplementos = False
-                terminal.MainRow.Con_Dto_Linea = True
-                terminal.MainRow.Peticion_Cambio = 0
-                terminal.MainRow.Depar_Defecto_Suplementos = 0
-                terminal.MainRow.Tipo_Precio_Regalo = 0
-                terminal.MainRow.OmitirPrecio_ActivarDosxUno = False
-                terminal.MainRow.Peticion_Cambio_Mesas = 0
-                terminal.MainRow.Pedir_Motivo_Abonos = False
-                terminal.MainRow.Pedir_Motivo_Anulaciones = False
-                terminal.MainRow.Pedir_Motivo_Invitaciones = False
-                terminal.MainRow.Empleados_Solo_Con_Dispositivo = False
-                terminal.MainRow.Numeracion_Vales = 0
-                terminal.MainRow.Diseno_Vales = ""
-                terminal.MainRow.Serie_Albaranes = ""
-                terminal.MainRow.Ticket_Regalo_Tda = False
-                terminal.MainRow.ServidorSQLCAT = ""
-                terminal.MainRow.ServidorSQLTAC = ""
-                terminal.MainRow.UsuarioCAT = ""
-                terminal.MainRow.UsuarioTAC = ""
-                terminal.MainRow.PasswordTAC = ""
-                terminal.MainRow.PasswordCAT = ""
-                terminal.MainRow.OpcionesAvanTAC = False
-                terminal.MainRow.OpcionesAvanCAT = False
-                terminal.MainRow.InstanciaSQLCAT = ""
-                terminal.MainRow.InstanciaSQLTAC = ""
-                terminal.MainRow.VisualizacionDisplayPeso = False
-                terminal.MainRow.Modo_Balanza = 0
-                terminal.MainRow.Mantener_PrecioManual_Barra = True
-                terminal.MainRow.Mantener_PrecioManual_Salon = False
-                terminal.MainRow.Disenyo_Entradas = "ENTDRV080.DIS"
-                terminal.MainRow.Disenyo_Consumicion = "ENTDRV080.DIS"
-                terminal.MainRow.Entradas_Para_Todos_Terminales = False
+                terminal.DatosTerminal.Codigo_Comunicaciones = 0
+                terminal.DatosTerminal.Codigo_TerminalComunicaciones = 0
+                terminal.DatosTerminal.Direccion_Mail_Propio = ""
+                terminal.DatosTerminal.Diseno_Comprobante_Tic_Aparc = "TIBMAT040.DIS"
+                terminal.DatosTerminal.Mejor_Precio_Cliente = False
+                terminal.DatosTerminal.No_Permitir_Cambio_Empleado_Por_Operacion = False
+                terminal.DatosTerminal.No_Cerrar_Turno_Si_Tickets_Aparcados = False
+                terminal.DatosTerminal.Activar_HoraFeliz = False
+                terminal.DatosTerminal.Activar_Diseno_Barra = False
+                terminal.DatosTerminal.Diseno_Barra = ""
+                terminal.DatosTerminal.Utilizar_Conf_ImpAux_DeBarra_Para_SalonesHandy = False
+                terminal.DatosTerminal.Utilizar_Conf_ImpAux_DeSalones_Para_Handys = True
+                terminal.DatosTerminal.AlRecuperar_TicAparcado = 1
+                terminal.DatosTerminal.Referencia_TicAparcado = 0
+                terminal.DatosTerminal.Codigo_Plantilla_Red = 0
+                terminal.DatosTerminal.Codigo_Plantilla_Com = 0
+                terminal.DatosTerminal.No_Enviar_Roturas_Generar_Fichero = False
+                terminal.DatosTerminal.Con_Suplementos = False
+                terminal.DatosTerminal.Con_Dto_Linea = True
+                terminal.DatosTerminal.Peticion_Cambio = 0
+                terminal.DatosTerminal.Depar_Defecto_Suplementos = 0
+                terminal.DatosTerminal.Tipo_Precio_Regalo = 0
+                terminal.DatosTerminal.OmitirPrecio_ActivarDosxUno = False
+                terminal.DatosTerminal.Peticion_Cambio_Mesas = 0
+                terminal.DatosTerminal.Pedir_Motivo_Abonos = False
+                terminal.DatosTerminal.Pedir_Motivo_Anulaciones = False
+                terminal.DatosTerminal.Pedir_Motivo_Invitaciones = False
+                terminal.DatosTerminal.Empleados_Solo_Con_Dispositivo = False
+                terminal.DatosTerminal.Numeracion_Vales = 0
+                terminal.DatosTerminal.Diseno_Vales = ""
+                terminal.DatosTerminal.Serie_Albaranes = ""
+                terminal.DatosTerminal.Ticket_Regalo_Tda = False
+                terminal.DatosTerminal.ServidorSQLCAT = ""
+                terminal.DatosTerminal.ServidorSQLTAC = ""
+                terminal.DatosTerminal.UsuarioCAT = ""
+                terminal.DatosTerminal.UsuarioTAC = ""
+                terminal.DatosTerminal.PasswordTAC = ""
+                terminal.DatosTerminal.PasswordCAT = ""
+                terminal.DatosTerminal.OpcionesAvanTAC = False
+                terminal.DatosTerminal.OpcionesAvanCAT = False
+                terminal.DatosTerminal.InstanciaSQLCAT = ""
+                terminal.DatosTerminal.InstanciaSQLTAC = ""
+                terminal.DatosTerminal.VisualizacionDisplayPeso = False
+                terminal.DatosTerminal.Modo_Balanza = 0
+                terminal.DatosTerminal.Mantener_PrecioManual_Barra = True
+                terminal.DatosTerminal.Mantener_PrecioManual_Salon = False
+                terminal.DatosTerminal.Disenyo_Entradas = "ENTDRV080.DIS"
+                terminal.DatosTerminal.Disenyo_Consumicion = "ENTDRV080.DIS"
+                terminal.DatosTerminal.Entradas_Para_Todos_Terminales = False
                 ' The start and end times of each weekday are both set to the current date at
                 ' import time.
-                terminal.MainRow.Lunes_HoraInicial = Date.Today
-                terminal.MainRow.Lunes_horaFinal = Date.Today
-                terminal.MainRow.Martes_HoraInicial = Date.Today
-                terminal.MainRow.Martes_HoraFinal = Date.Today
-                terminal.MainRow.Miercoles_HoraInicial = Date.Today
-                terminal.MainRow.Miercoles_HoraFinal = Date.Today
-                terminal.MainRow.Jueves_HoraInicial = Date.Today
-                terminal.MainRow.Jueves_HoraFinal = Date.Today
-                terminal.MainRow.Viernes_HoraInicial = Date.Today
-                terminal.MainRow.Viernes_HoraFinal = Date.Today
-                terminal.MainRow.Sabado_HoraInicial = Date.Today
-                terminal.MainRow.Sabado_HoraFinal = Date.Today
-                terminal.MainRow.Domingo_HoraInicial = Date.Today
-                terminal.MainRow.Domingo_HoraFinal = Date.Today
-                terminal.MainRow.Texto_Consumicion = ""
-                terminal.MainRow.Diseno_Guardarropa = "GRPMAT080.DIS"
-                terminal.MainRow.Tipo_Impresion_Informes = 1
-                terminal.MainRow.Opcion_PuestaACero_Perchas = 1
-                terminal.MainRow.Opcion_PuestaACero_Consumiciones = 1
-                terminal.MainRow.Enviar_Recaudacion_PorEmail_AlCierre = 0
-                terminal.MainRow.Codigo_Config_Email = 0
-                terminal.MainRow.Email_Destinatario = ""
-                terminal.MainRow.Repartidor_PorDefecto = 0
-                terminal.MainRow.Diseno_Bonos = "BONDRV080.DIS"
-                terminal.MainRow.Peticion_FPEnTicketsSDO = False
-                terminal.MainRow.DevoluIVA = False
-                terminal.MainRow.Impresora_Pedidos_Almacen = 0
-                terminal.MainRow.Forzar_Cliente_Empleado = False
-                terminal.MainRow.AvisarSiClienteConTicketsPendientes = False
-                terminal.MainRow.Impresora_DocumentosGestion = 0
-                terminal.MainRow.BorrarDisplayDespuesDeTicket = False
-                terminal.MainRow.Opcion_AnularApuntesCaja = 1
-                terminal.MainRow.Vending_HoraCierreAutomatico = CapaUtil.zSQL.FechaMinima()
-                terminal.MainRow.Vending_TipoCierre = 0
-                terminal.MainRow.Esperar_Avisos_Jalsavelnda = False
-                terminal.MainRow.Diseno_Avisos_Cocina = ""
-                terminal.MainRow.Enviar_Datos_Comunicaciones_Cierre_Turno = False
-                terminal.MainRow.Enviar_Datos_Red_Cierre_Turno = False
-                terminal.MainRow.Multiseleccion_Lineas = True
-                terminal.MainRow.ImpAux_Imprimir_Aviso_Traspaso = False
-                terminal.MainRow.ImpAux_Diseno_Aviso_Traspaso = ""
-                terminal.MainRow.ImpAux_Imprimir_BaseFF = False
-                terminal.MainRow.Perfil_ColoresTPV = 0
-                terminal.MainRow.VisualizarOpcion_EnviosEmail = False
-                terminal.MainRow.Pedir_Motivo_AnulacionesComprobante = False
-                terminal.MainRow.Pedir_Motivo_AnulacionesCocina = False
-                terminal.MainRow.TipoOrdenacion_ImpAux = 0
-                terminal.MainRow.Pedir_Cod_Informativo = False
-                terminal.MainRow.Asignar_CPCli_A_CodInformativo = False
-                terminal.MainRow.ConCliente_PermitirFacSim = True
-                terminal.MainRow.ConCliente_PermitirFacAlbaran = False
-                terminal.MainRow.ConCliente_PermitirAlbaran = False
-                terminal.MainRow.NumDias_AbrirCaja = 0
-                terminal.MainRow.BloquearAperturaSiDiasSuperiores = False
-                terminal.MainRow.MonitorDeEntrega_Activo = False
-                terminal.MainRow.Direccion_MonitorDeEntrega = ""
-                terminal.MainRow.ImpAux_TipoRecepcionAvisosMonitor = 0
-                terminal.MainRow.AvisoBarra_MonitorDeEntrega = 1
-                terminal.MainRow.AvisoMesas_MonitorDeEntrega = 1
-                terminal.MainRow.FormaPago_ParaErrores = 1
-                terminal.MainRow.DesactivarPagoDirectoConsumoPersonal = False
-                terminal.MainRow.No_Cerrar_Turno_Si_Tickets_SDO_Pendientes = False
-                terminal.MainRow.No_Cerrar_Dias_Si_Tickets_Aparcados = False
-                terminal.MainRow.No_Cerrar_Dia_Si_Mesa_Con_Saldo = False
-                terminal.MainRow.No_Cerrar_Dia_Si_Tickets_SDO_Pendientes = False
-                terminal.MainRow.VisualizarEtiquetaComprobanteEnTpv = False
-                terminal.MainRow.ImpAux_PresupuestosTpv = 0
-                terminal.MainRow.Diseno_PresupuestosTpv = ""
+                terminal.DatosTerminal.Lunes_HoraInicial = Date.Today
+                terminal.DatosTerminal.Lunes_horaFinal = Date.Today
+                terminal.DatosTerminal.Martes_HoraInicial = Date.Today
+                terminal.DatosTerminal.Martes_HoraFinal = Date.Today
+                terminal.DatosTerminal.Miercoles_HoraInicial = Date.Today
+                terminal.DatosTerminal.Miercoles_HoraFinal = Date.Today
+                terminal.DatosTerminal.Jueves_HoraInicial = Date.Today
+                terminal.DatosTerminal.Jueves_HoraFinal = Date.Today
+                terminal.DatosTerminal.Viernes_HoraInicial = Date.Today
+                terminal.DatosTerminal.Viernes_HoraFinal = Date.Today
+                terminal.DatosTerminal.Sabado_HoraInicial = Date.Today
+                terminal.DatosTerminal.Sabado_HoraFinal = Date.Today
+                terminal.DatosTerminal.Domingo_HoraInicial = Date.Today
+                terminal.DatosTerminal.Domingo_HoraFinal = Date.Today
+                terminal.DatosTerminal.Texto_Consumicion = ""
+                terminal.DatosTerminal.Diseno_Guardarropa = "GRPMAT080.DIS"
+                terminal.DatosTerminal.Tipo_Impresion_Informes = 1
+                terminal.DatosTerminal.Opcion_PuestaACero_Perchas = 1
+                terminal.DatosTerminal.Opcion_PuestaACero_Consumiciones = 1
+                terminal.DatosTerminal.Enviar_Recaudacion_PorEmail_AlCierre = 0
+                terminal.DatosTerminal.Codigo_Config_Email = 0
+                terminal.DatosTerminal.Email_Destinatario = ""
+                terminal.DatosTerminal.Repartidor_PorDefecto = 0
+                terminal.DatosTerminal.Diseno_Bonos = "BONDRV080.DIS"
+                terminal.DatosTerminal.Peticion_FPEnTicketsSDO = False
+                terminal.DatosTerminal.DevoluIVA = False
+                terminal.DatosTerminal.Impresora_Pedidos_Almacen = 0
+                terminal.DatosTerminal.Forzar_Cliente_Empleado = False
+                terminal.DatosTerminal.AvisarSiClienteConTicketsPendientes = False
+                terminal.DatosTerminal.Impresora_DocumentosGestion = 0
+                terminal.DatosTerminal.BorrarDisplayDespuesDeTicket = False
+                terminal.DatosTerminal.Opcion_AnularApuntesCaja = 1
+                terminal.DatosTerminal.Vending_HoraCierreAutomatico = CapaUtil.zSQL.FechaMinima()
+                terminal.DatosTerminal.Vending_TipoCierre = 0
+                terminal.DatosTerminal.Esperar_Avisos_Jalsavelnda = False
+                terminal.DatosTerminal.Diseno_Avisos_Cocina = ""
+                terminal.DatosTerminal.Enviar_Datos_Comunicaciones_Cierre_Turno = False
+                terminal.DatosTerminal.Enviar_Datos_Red_Cierre_Turno = False
+                terminal.DatosTerminal.Multiseleccion_Lineas = True
+                terminal.DatosTerminal.ImpAux_Imprimir_Aviso_Traspaso = False
+                terminal.DatosTerminal.ImpAux_Diseno_Aviso_Traspaso = ""
+                terminal.DatosTerminal.ImpAux_Imprimir_BaseFF = False
+                terminal.DatosTerminal.Perfil_ColoresTPV = 0
+                terminal.DatosTerminal.VisualizarOpcion_EnviosEmail = False
+                terminal.DatosTerminal.Pedir_Motivo_AnulacionesComprobante = False
+                terminal.DatosTerminal.Pedir_Motivo_AnulacionesCocina = False
+                terminal.DatosTerminal.TipoOrdenacion_ImpAux = 0
+                terminal.DatosTerminal.Pedir_Cod_Informativo = False
+                terminal.DatosTerminal.Asignar_CPCli_A_CodInformativo = False
+                terminal.DatosTerminal.ConCliente_PermitirFacSim = True
+                terminal.DatosTerminal.ConCliente_PermitirFacAlbaran = False
+                terminal.DatosTerminal.ConCliente_PermitirAlbaran = False
+                terminal.DatosTerminal.NumDias_AbrirCaja = 0
+                terminal.DatosTerminal.BloquearAperturaSiDiasSuperiores = False
+                terminal.DatosTerminal.MonitorDeEntrega_Activo = False
+                terminal.DatosTerminal.Direccion_MonitorDeEntrega = ""
+                terminal.DatosTerminal.ImpAux_TipoRecepcionAvisosMonitor = 0
+                terminal.DatosTerminal.AvisoBarra_MonitorDeEntrega = 1
+                terminal.DatosTerminal.AvisoMesas_MonitorDeEntrega = 1
+                terminal.DatosTerminal.FormaPago_ParaErrores = 1
+                terminal.DatosTerminal.DesactivarPagoDirectoConsumoPersonal = False
+                terminal.DatosTerminal.No_Cerrar_Turno_Si_Tickets_SDO_Pendientes = False
+                terminal.DatosTerminal.No_Cerrar_Dias_Si_Tickets_Aparcados = False
+                terminal.DatosTerminal.No_Cerrar_Dia_Si_Mesa_Con_Saldo = False
+                terminal.DatosTerminal.No_Cerrar_Dia_Si_Tickets_SDO_Pendientes = False
+                terminal.DatosTerminal.VisualizarEtiquetaComprobanteEnTpv = False
+                terminal.DatosTerminal.ImpAux_PresupuestosTpv = 0
+                terminal.DatosTerminal.Diseno_PresupuestosTpv = ""
 
                 'Impresoras auxiliares
                 linea = 0
@@ -436,80 +436,80 @@ Partial Public Class ArticleImporter
                     Dim qw As DataColumn, e As String
                     e = "Terminal " & Pp.CampoCodigo(1, 0)
 
-                    For Each qw In CType(terminal.MainRow, DataRow).GetColumnsInError
+                    For Each qw In CType(terminal.DatosTerminal, DataRow).GetColumnsInError
 
                         Select Case qw.ColumnName
                             Case "Almacen_Salida"
                                 ' The warehouse, local and salon references fall back to generic
                                 ' code 99 instead of being cleared.
-                                terminal.MainRow.Almacen_Salida = 99
+                                terminal.DatosTerminal.Almacen_Salida = 99
                                 AddLog(e & " Código de Almacen: " & Pp.CampoCodigo(138, 0) & " inexistente. Se configurará código genérico 99", 1)
 
                             Case "Codigo_Local"
-                                terminal.MainRow.Codigo_Local = 99
+                                terminal.DatosTerminal.Codigo_Local = 99
                                 AddLog(e & " Código de local: " & Pp.CampoCodigo(137, 0) & " inexistente, se configurará código de local genérico 99", 1)
 
                             Case "Salon_Defecto"
-                                terminal.MainRow.Salon_Defecto = 99
+                                terminal.DatosTerminal.Salon_Defecto = 99
                                 AddLog(e & " Código de Salon: " & Pp.CampoCodigo(9, 0) & " inexistente, se configurará código genérico 99", 1)
 
                             ' Only the first payment method is replaced with generic code 99.
                             ' Methods 2 to 10 are cleared to 0, so a terminal always keeps at
                             ' least one payment method.
                             Case "Forma_Pago1"
-                                terminal.MainRow.Forma_Pago1 = 99
+                                terminal.DatosTerminal.Forma_Pago1 = 99
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(90, 0) & " inexistente. Se configurará código genérico 99", 1)
 
                             Case "Forma_Pago2"
-                                terminal.MainRow.Forma_Pago2 = 0
+                                terminal.DatosTerminal.Forma_Pago2 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(91, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago3"
-                                terminal.MainRow.Forma_Pago3 = 0
+                                terminal.DatosTerminal.Forma_Pago3 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(92, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago4"
-                                terminal.MainRow.Forma_Pago4 = 0
+                                terminal.DatosTerminal.Forma_Pago4 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(93, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago5"
-                                terminal.MainRow.Forma_Pago5 = 0
+                                terminal.DatosTerminal.Forma_Pago5 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(94, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago6"
-                                terminal.MainRow.Forma_Pago6 = 0
+                                terminal.DatosTerminal.Forma_Pago6 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(95, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago7"
-                                terminal.MainRow.Forma_Pago7 = 0
+                                terminal.DatosTerminal.Forma_Pago7 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(96, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago8"
-                                terminal.MainRow.Forma_Pago8 = 0
+                                terminal.DatosTerminal.Forma_Pago8 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(97, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago9"
-                                terminal.MainRow.Forma_Pago9 = 0
+                                terminal.DatosTerminal.Forma_Pago9 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(98, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago10"
-                                terminal.MainRow.Forma_Pago10 = 0
+                                terminal.DatosTerminal.Forma_Pago10 = 0
                                 AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(99, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Impresora_Comprobante_Tic_Aparc"
-                                terminal.MainRow.Impresora_Comprobante_Tic_Aparc = 0
+                                terminal.DatosTerminal.Impresora_Comprobante_Tic_Aparc = 0
                                 AddLog(e & " Impresora " & Pp.CampoCodigo(83, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Impresora_Cajon"
-                                terminal.MainRow.Impresora_Cajon = 0
+                                terminal.DatosTerminal.Impresora_Cajon = 0
                                 AddLog(e & " Impresora " & Pp.CampoCodigo(86, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Impresora_Informes"
-                                terminal.MainRow.Impresora_Informes = 0
+                                terminal.DatosTerminal.Impresora_Informes = 0
                                 AddLog(e & " Impresora " & Pp.CampoCodigo(87, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Impresora_Display"
-                                terminal.MainRow.Impresora_Display = 0
+                                terminal.DatosTerminal.Impresora_Display = 0
                                 AddLog(e & " Impresora " & Pp.CampoCodigo(88, 0) & " inexistente. Se omitirá", 1)
 
                             ' Any column without a known replacement is written to both log

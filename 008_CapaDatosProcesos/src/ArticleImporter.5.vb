@@ -57,11 +57,11 @@ Partial Public Class ArticleImporter
 			' Nuevo must come before any property is set. The record is keyed by the row's code in
 			' field 1.
 			cParamG.Nuevo(drFATS.CampoCodigo(1, 0))
-			cParamG.pTPV_Normal.Tipo_Precio_Desglose_Almacen = drFATS.CampoDecimal(65, 1)
+			cParamG.SystemSettings.Tipo_Precio_Desglose_Almacen = drFATS.CampoDecimal(65, 1)
 
 			' Tax names are fixed here and are not read from the source.
-			cParamG.pTPV_Normal.Nombre_Impuesto_Largo = "IVA"
-			cParamG.pTPV_Normal.Nombre_Impuesto_Corto = "IVA"
+			cParamG.SystemSettings.Nombre_Impuesto_Largo = "IVA"
+			cParamG.SystemSettings.Nombre_Impuesto_Corto = "IVA"
 
 			' The flag file is read again for every general parameter row. Indices up to 62 are
 			' read, so a non-Nothing array needs at least 63 elements, or IndexOutOfRangeException
@@ -70,319 +70,319 @@ Partial Public Class ArticleImporter
 			' Both branches set the same non-report defaults, such as languages, the search option
 			' and the demo switches. A change to one branch must be repeated in the other.
 			If vNum IsNot Nothing Then
-				cParamG.pTPV_Normal.Apuntes_Caja = vNum(1)
-				cParamG.pTPV_Normal.Tickets_Barra = vNum(2)
+				cParamG.SystemSettings.Apuntes_Caja = vNum(1)
+				cParamG.SystemSettings.Tickets_Barra = vNum(2)
 				' Reports with no position in the file are always False, even when the file is
 				' read.
-				cParamG.pTPV_Normal.Tickets_Mesas = False
-				cParamG.pTPV_Normal.Facturas_Albaranes = False
-				cParamG.pTPV_Normal.Resumen_Total = False
-				cParamG.pTPV_Normal.InfDepar_Ventas = vNum(4)
-				cParamG.pTPV_Normal.InfPlus_Depar_Personal = vNum(5)
-				cParamG.pTPV_Normal.InfPlus_Depar_General = vNum(6)
-				cParamG.pTPV_Normal.Horas = vNum(14)
-				cParamG.pTPV_Normal.Detalle_Horas = vNum(15)
-				cParamG.pTPV_Normal.Articulos_Horas = vNum(16)
-				cParamG.pTPV_Normal.Seguimiento_Articulo = False
-				cParamG.pTPV_Normal.Anulaciones = vNum(18)
-				cParamG.pTPV_Normal.Empleados = vNum(19)
-				cParamG.pTPV_Normal.Resumen_Diario = vNum(20)
-				cParamG.pTPV_Normal.Total_Ventas = vNum(21)
-				cParamG.pTPV_Normal.Arqueo_Caja = vNum(22)
-				cParamG.pTPV_Normal.Abonos = vNum(23)
-				cParamG.pTPV_Normal.Comisiones = vNum(24)
-				cParamG.pTPV_Normal.Comisiones_Plus = vNum(25)
-				cParamG.pTPV_Normal.Traspaso_Hotel = False
-				cParamG.pTPV_Normal.Mesas = False
-				cParamG.pTPV_Normal.Facturas_Pendientes = False
-				cParamG.pTPV_Normal.Invitaciones = False
-				cParamG.pTPV_Normal.Personal = vNum(30)
-				cParamG.pTPV_Normal.Propinas = False
-				cParamG.pTPV_Normal.Invitaciones_Mesas = False
-				cParamG.pTPV_Normal.Menus = False
-				cParamG.pTPV_Normal.FastFood = False
-				cParamG.pTPV_Normal.Tickedts_Agrupados = vNum(37)
-				cParamG.pTPV_Normal.Descuentos = vNum(38)
-				cParamG.pTPV_Normal.Resumen_Iva = vNum(47)
-				cParamG.pTPV_Normal.InfPlus_Empleados = vNum(48)
-				cParamG.pTPV_Normal.Plus_Descuentos = vNum(51)
-				cParamG.pTPV_Normal.Tickets_Empleados = vNum(53)
-				cParamG.pTPV_Normal.InfAbc_Plus = vNum(55)
-				cParamG.pTPV_Normal.Combinados = False
-				cParamG.pTPV_Normal.Agrupacion_Plus = False
-				cParamG.pTPV_Normal.Packs = False
-				cParamG.pTPV_Normal.InfDepar_Desglosado = False
-				cParamG.pTPV_Normal.InfPlus_Desglosados = vNum(62)
-				cParamG.pTPV_Normal.Dias_Semana = False
-				cParamG.pTPV_Normal.Anulaciones_Mesas = False
-				cParamG.pTPV_Normal.Caja_Por_Conceptos = False
-				cParamG.pTPV_Normal.Albaranes = False
-				cParamG.pTPV_Normal.Abc_Plus = False
-				cParamG.pTPV_Normal.ABC_PlusDepartamentos = False
-				cParamG.pTPV_Normal.Plus_Dtos = False
-				cParamG.pTPV_Normal.Plus_Empleados = False
-				cParamG.pTPV_Normal.Departamento_Ventas = False
-				cParamG.pTPV_Normal.Departamentos_Personal = False
-				cParamG.pTPV_Normal.Departamentos_General = False
-				cParamG.pTPV_Normal.Departamentos_Desglosado = False
-				cParamG.pTPV_Normal.Plus_Venta = False
-				cParamG.pTPV_Normal.Plus_Personal = False
-				cParamG.pTPV_Normal.Plus_General = False
-				cParamG.pTPV_Normal.Plus_Depar_Venta = False
-				cParamG.pTPV_Normal.Plus_Depar_Personal = False
-				cParamG.pTPV_Normal.Plus_Depar_General = False
-				cParamG.pTPV_Normal.Plus_Desglosado = False
+				cParamG.SystemSettings.Tickets_Mesas = False
+				cParamG.SystemSettings.Facturas_Albaranes = False
+				cParamG.SystemSettings.Resumen_Total = False
+				cParamG.SystemSettings.InfDepar_Ventas = vNum(4)
+				cParamG.SystemSettings.InfPlus_Depar_Personal = vNum(5)
+				cParamG.SystemSettings.InfPlus_Depar_General = vNum(6)
+				cParamG.SystemSettings.Horas = vNum(14)
+				cParamG.SystemSettings.Detalle_Horas = vNum(15)
+				cParamG.SystemSettings.Articulos_Horas = vNum(16)
+				cParamG.SystemSettings.Seguimiento_Articulo = False
+				cParamG.SystemSettings.Anulaciones = vNum(18)
+				cParamG.SystemSettings.Empleados = vNum(19)
+				cParamG.SystemSettings.Resumen_Diario = vNum(20)
+				cParamG.SystemSettings.Total_Ventas = vNum(21)
+				cParamG.SystemSettings.Arqueo_Caja = vNum(22)
+				cParamG.SystemSettings.Abonos = vNum(23)
+				cParamG.SystemSettings.Comisiones = vNum(24)
+				cParamG.SystemSettings.Comisiones_Plus = vNum(25)
+				cParamG.SystemSettings.Traspaso_Hotel = False
+				cParamG.SystemSettings.Mesas = False
+				cParamG.SystemSettings.Facturas_Pendientes = False
+				cParamG.SystemSettings.Invitaciones = False
+				cParamG.SystemSettings.Personal = vNum(30)
+				cParamG.SystemSettings.Propinas = False
+				cParamG.SystemSettings.Invitaciones_Mesas = False
+				cParamG.SystemSettings.Menus = False
+				cParamG.SystemSettings.FastFood = False
+				cParamG.SystemSettings.Tickedts_Agrupados = vNum(37)
+				cParamG.SystemSettings.Descuentos = vNum(38)
+				cParamG.SystemSettings.Resumen_Iva = vNum(47)
+				cParamG.SystemSettings.InfPlus_Empleados = vNum(48)
+				cParamG.SystemSettings.Plus_Descuentos = vNum(51)
+				cParamG.SystemSettings.Tickets_Empleados = vNum(53)
+				cParamG.SystemSettings.InfAbc_Plus = vNum(55)
+				cParamG.SystemSettings.Combinados = False
+				cParamG.SystemSettings.Agrupacion_Plus = False
+				cParamG.SystemSettings.Packs = False
+				cParamG.SystemSettings.InfDepar_Desglosado = False
+				cParamG.SystemSettings.InfPlus_Desglosados = vNum(62)
+				cParamG.SystemSettings.Dias_Semana = False
+				cParamG.SystemSettings.Anulaciones_Mesas = False
+				cParamG.SystemSettings.Caja_Por_Conceptos = False
+				cParamG.SystemSettings.Albaranes = False
+				cParamG.SystemSettings.Abc_Plus = False
+				cParamG.SystemSettings.ABC_PlusDepartamentos = False
+				cParamG.SystemSettings.Plus_Dtos = False
+				cParamG.SystemSettings.Plus_Empleados = False
+				cParamG.SystemSettings.Departamento_Ventas = False
+				cParamG.SystemSettings.Departamentos_Personal = False
+				cParamG.SystemSettings.Departamentos_General = False
+				cParamG.SystemSettings.Departamentos_Desglosado = False
+				cParamG.SystemSettings.Plus_Venta = False
+				cParamG.SystemSettings.Plus_Personal = False
+				cParamG.SystemSettings.Plus_General = False
+				cParamG.SystemSettings.Plus_Depar_Venta = False
+				cParamG.SystemSettings.Plus_Depar_Personal = False
+				cParamG.SystemSettings.Plus_Depar_General = False
+				cParamG.SystemSettings.Plus_Desglosado = False
 
-				cParamG.pTPV_Normal.Idioma1_Activo = True
-				cParamG.pTPV_Normal.Idioma2_Activo = False
-				cParamG.pTPV_Normal.Idioma3_Activo = False
-				cParamG.pTPV_Normal.Idioma4_Activo = False
-				cParamG.pTPV_Normal.Descripcion_Idioma1 = ""
-				cParamG.pTPV_Normal.Descripcion_Idioma2 = ""
-				cParamG.pTPV_Normal.Descripcion_Idioma3 = ""
-				cParamG.pTPV_Normal.Descripcion_Idioma4 = ""
-				cParamG.pTPV_Normal.Ruta_Bandera_Idioma1 = ""
-				cParamG.pTPV_Normal.Ruta_Bandera_Idioma2 = ""
-				cParamG.pTPV_Normal.Ruta_Bandera_Idioma3 = ""
-				cParamG.pTPV_Normal.Ruta_Bandera_Idioma4 = ""
-				cParamG.pTPV_Normal.Activar_Idioma_Venta_Carta = False
+				cParamG.SystemSettings.Idioma1_Activo = True
+				cParamG.SystemSettings.Idioma2_Activo = False
+				cParamG.SystemSettings.Idioma3_Activo = False
+				cParamG.SystemSettings.Idioma4_Activo = False
+				cParamG.SystemSettings.Descripcion_Idioma1 = ""
+				cParamG.SystemSettings.Descripcion_Idioma2 = ""
+				cParamG.SystemSettings.Descripcion_Idioma3 = ""
+				cParamG.SystemSettings.Descripcion_Idioma4 = ""
+				cParamG.SystemSettings.Ruta_Bandera_Idioma1 = ""
+				cParamG.SystemSettings.Ruta_Bandera_Idioma2 = ""
+				cParamG.SystemSettings.Ruta_Bandera_Idioma3 = ""
+				cParamG.SystemSettings.Ruta_Bandera_Idioma4 = ""
+				cParamG.SystemSettings.Activar_Idioma_Venta_Carta = False
 
-				cParamG.pTPV_Normal.InvitacionesMotivos = False
-				cParamG.pTPV_Normal.InvitacionesMotivosAgrupado = False
+				cParamG.SystemSettings.InvitacionesMotivos = False
+				cParamG.SystemSettings.InvitacionesMotivosAgrupado = False
 
-				cParamG.pTPV_Normal.Departamentos_Empleados = False
-				cParamG.pTPV_Normal.InfDepartamentos_Empleados = False
+				cParamG.SystemSettings.Departamentos_Empleados = False
+				cParamG.SystemSettings.InfDepartamentos_Empleados = False
 
-				cParamG.pTPV_Normal.DiferenciaPrecios = False
-				cParamG.pTPV_Normal.Opcion_Buscador = 1
+				cParamG.SystemSettings.DiferenciaPrecios = False
+				cParamG.SystemSettings.Opcion_Buscador = 1
 
-				cParamG.pTPV_Normal.Comisiones_Plus_Repartidores = False
-				cParamG.pTPV_Normal.Comisiones_Repartidores = False
+				cParamG.SystemSettings.Comisiones_Plus_Repartidores = False
+				cParamG.SystemSettings.Comisiones_Repartidores = False
 
-				cParamG.pTPV_Normal.Activar_Demo_Vending = False
-				cParamG.pTPV_Normal.Activar_Demo_Jalsavelnda = False
+				cParamG.SystemSettings.Activar_Demo_Vending = False
+				cParamG.SystemSettings.Activar_Demo_Jalsavelnda = False
 
-				cParamG.pTPV_Normal.Diseno_Reservas_Hosteleria = ""
+				cParamG.SystemSettings.Diseno_Reservas_Hosteleria = ""
 
-				cParamG.pTPV_Normal.LineasDetalle_CajonAutom = False
+				cParamG.SystemSettings.LineasDetalle_CajonAutom = False
 
 			Else
 				' Without flag data every report is off. The remaining values match the branch
 				' above.
-				cParamG.pTPV_Normal.Apuntes_Caja = False
-				cParamG.pTPV_Normal.Tickets_Barra = False
-				cParamG.pTPV_Normal.Tickets_Mesas = False
-				cParamG.pTPV_Normal.Facturas_Albaranes = False
-				cParamG.pTPV_Normal.Resumen_Total = False
-				cParamG.pTPV_Normal.InfDepar_Ventas = False
-				cParamG.pTPV_Normal.InfPlus_Depar_Personal = False
-				cParamG.pTPV_Normal.InfPlus_Depar_General = False
-				cParamG.pTPV_Normal.Horas = False
-				cParamG.pTPV_Normal.Detalle_Horas = False
-				cParamG.pTPV_Normal.Articulos_Horas = False
-				cParamG.pTPV_Normal.Seguimiento_Articulo = False
-				cParamG.pTPV_Normal.Anulaciones = False
-				cParamG.pTPV_Normal.Empleados = False
-				cParamG.pTPV_Normal.Resumen_Diario = False
-				cParamG.pTPV_Normal.Total_Ventas = False
-				cParamG.pTPV_Normal.Arqueo_Caja = False
-				cParamG.pTPV_Normal.Abonos = False
-				cParamG.pTPV_Normal.Comisiones = False
-				cParamG.pTPV_Normal.Comisiones_Plus = False
-				cParamG.pTPV_Normal.Traspaso_Hotel = False
-				cParamG.pTPV_Normal.Mesas = False
-				cParamG.pTPV_Normal.Facturas_Pendientes = False
-				cParamG.pTPV_Normal.Invitaciones = False
-				cParamG.pTPV_Normal.Personal = False
-				cParamG.pTPV_Normal.Propinas = False
-				cParamG.pTPV_Normal.Invitaciones_Mesas = False
-				cParamG.pTPV_Normal.Menus = False
-				cParamG.pTPV_Normal.FastFood = False
-				cParamG.pTPV_Normal.Tickedts_Agrupados = False
-				cParamG.pTPV_Normal.Descuentos = False
-				cParamG.pTPV_Normal.Resumen_Iva = False
-				cParamG.pTPV_Normal.InfPlus_Empleados = False
-				cParamG.pTPV_Normal.Plus_Descuentos = False
-				cParamG.pTPV_Normal.Tickets_Empleados = False
-				cParamG.pTPV_Normal.InfAbc_Plus = False
-				cParamG.pTPV_Normal.Combinados = False
-				cParamG.pTPV_Normal.Agrupacion_Plus = False
-				cParamG.pTPV_Normal.Packs = False
-				cParamG.pTPV_Normal.InfDepar_Desglosado = False
-				cParamG.pTPV_Normal.InfPlus_Desglosados = False
-				cParamG.pTPV_Normal.Dias_Semana = False
-				cParamG.pTPV_Normal.Anulaciones_Mesas = False
-				cParamG.pTPV_Normal.Caja_Por_Conceptos = False
-				cParamG.pTPV_Normal.Albaranes = False
-				cParamG.pTPV_Normal.ABC_PlusDepartamentos = False
-				cParamG.pTPV_Normal.Abc_Plus = False
-				cParamG.pTPV_Normal.Plus_Dtos = False
-				cParamG.pTPV_Normal.Plus_Empleados = False
-				cParamG.pTPV_Normal.Departamento_Ventas = False
-				cParamG.pTPV_Normal.Departamentos_Personal = False
-				cParamG.pTPV_Normal.Departamentos_General = False
-				cParamG.pTPV_Normal.Departamentos_Desglosado = False
-				cParamG.pTPV_Normal.Plus_Venta = False
-				cParamG.pTPV_Normal.Plus_Personal = False
-				cParamG.pTPV_Normal.Plus_General = False
-				cParamG.pTPV_Normal.Plus_Depar_Venta = False
-				cParamG.pTPV_Normal.Plus_Depar_Personal = False
-				cParamG.pTPV_Normal.Plus_Depar_General = False
-				cParamG.pTPV_Normal.Plus_Desglosado = False
+				cParamG.SystemSettings.Apuntes_Caja = False
+				cParamG.SystemSettings.Tickets_Barra = False
+				cParamG.SystemSettings.Tickets_Mesas = False
+				cParamG.SystemSettings.Facturas_Albaranes = False
+				cParamG.SystemSettings.Resumen_Total = False
+				cParamG.SystemSettings.InfDepar_Ventas = False
+				cParamG.SystemSettings.InfPlus_Depar_Personal = False
+				cParamG.SystemSettings.InfPlus_Depar_General = False
+				cParamG.SystemSettings.Horas = False
+				cParamG.SystemSettings.Detalle_Horas = False
+				cParamG.SystemSettings.Articulos_Horas = False
+				cParamG.SystemSettings.Seguimiento_Articulo = False
+				cParamG.SystemSettings.Anulaciones = False
+				cParamG.SystemSettings.Empleados = False
+				cParamG.SystemSettings.Resumen_Diario = False
+				cParamG.SystemSettings.Total_Ventas = False
+				cParamG.SystemSettings.Arqueo_Caja = False
+				cParamG.SystemSettings.Abonos = False
+				cParamG.SystemSettings.Comisiones = False
+				cParamG.SystemSettings.Comisiones_Plus = False
+				cParamG.SystemSettings.Traspaso_Hotel = False
+				cParamG.SystemSettings.Mesas = False
+				cParamG.SystemSettings.Facturas_Pendientes = False
+				cParamG.SystemSettings.Invitaciones = False
+				cParamG.SystemSettings.Personal = False
+				cParamG.SystemSettings.Propinas = False
+				cParamG.SystemSettings.Invitaciones_Mesas = False
+				cParamG.SystemSettings.Menus = False
+				cParamG.SystemSettings.FastFood = False
+				cParamG.SystemSettings.Tickedts_Agrupados = False
+				cParamG.SystemSettings.Descuentos = False
+				cParamG.SystemSettings.Resumen_Iva = False
+				cParamG.SystemSettings.InfPlus_Empleados = False
+				cParamG.SystemSettings.Plus_Descuentos = False
+				cParamG.SystemSettings.Tickets_Empleados = False
+				cParamG.SystemSettings.InfAbc_Plus = False
+				cParamG.SystemSettings.Combinados = False
+				cParamG.SystemSettings.Agrupacion_Plus = False
+				cParamG.SystemSettings.Packs = False
+				cParamG.SystemSettings.InfDepar_Desglosado = False
+				cParamG.SystemSettings.InfPlus_Desglosados = False
+				cParamG.SystemSettings.Dias_Semana = False
+				cParamG.SystemSettings.Anulaciones_Mesas = False
+				cParamG.SystemSettings.Caja_Por_Conceptos = False
+				cParamG.SystemSettings.Albaranes = False
+				cParamG.SystemSettings.ABC_PlusDepartamentos = False
+				cParamG.SystemSettings.Abc_Plus = False
+				cParamG.SystemSettings.Plus_Dtos = False
+				cParamG.SystemSettings.Plus_Empleados = False
+				cParamG.SystemSettings.Departamento_Ventas = False
+				cParamG.SystemSettings.Departamentos_Personal = False
+				cParamG.SystemSettings.Departamentos_General = False
+				cParamG.SystemSettings.Departamentos_Desglosado = False
+				cParamG.SystemSettings.Plus_Venta = False
+				cParamG.SystemSettings.Plus_Personal = False
+				cParamG.SystemSettings.Plus_General = False
+				cParamG.SystemSettings.Plus_Depar_Venta = False
+				cParamG.SystemSettings.Plus_Depar_Personal = False
+				cParamG.SystemSettings.Plus_Depar_General = False
+				cParamG.SystemSettings.Plus_Desglosado = False
 
-				cParamG.pTPV_Normal.Idioma1_Activo = True
-				cParamG.pTPV_Normal.Idioma2_Activo = False
-				cParamG.pTPV_Normal.Idioma3_Activo = False
-				cParamG.pTPV_Normal.Idioma4_Activo = False
-				cParamG.pTPV_Normal.Descripcion_Idioma1 = ""
-				cParamG.pTPV_Normal.Descripcion_Idioma2 = ""
-				cParamG.pTPV_Normal.Descripcion_Idioma3 = ""
-				cParamG.pTPV_Normal.Descripcion_Idioma4 = ""
-				cParamG.pTPV_Normal.Ruta_Bandera_Idioma1 = ""
-				cParamG.pTPV_Normal.Ruta_Bandera_Idioma2 = ""
-				cParamG.pTPV_Normal.Ruta_Bandera_Idioma3 = ""
-				cParamG.pTPV_Normal.Ruta_Bandera_Idioma4 = ""
-				cParamG.pTPV_Normal.Activar_Idioma_Venta_Carta = False
+				cParamG.SystemSettings.Idioma1_Activo = True
+				cParamG.SystemSettings.Idioma2_Activo = False
+				cParamG.SystemSettings.Idioma3_Activo = False
+				cParamG.SystemSettings.Idioma4_Activo = False
+				cParamG.SystemSettings.Descripcion_Idioma1 = ""
+				cParamG.SystemSettings.Descripcion_Idioma2 = ""
+				cParamG.SystemSettings.Descripcion_Idioma3 = ""
+				cParamG.SystemSettings.Descripcion_Idioma4 = ""
+				cParamG.SystemSettings.Ruta_Bandera_Idioma1 = ""
+				cParamG.SystemSettings.Ruta_Bandera_Idioma2 = ""
+				cParamG.SystemSettings.Ruta_Bandera_Idioma3 = ""
+				cParamG.SystemSettings.Ruta_Bandera_Idioma4 = ""
+				cParamG.SystemSettings.Activar_Idioma_Venta_Carta = False
 
-				cParamG.pTPV_Normal.InvitacionesMotivos = False
-				cParamG.pTPV_Normal.InvitacionesMotivosAgrupado = False
+				cParamG.SystemSettings.InvitacionesMotivos = False
+				cParamG.SystemSettings.InvitacionesMotivosAgrupado = False
 
-				cParamG.pTPV_Normal.Departamentos_Empleados = False
-				cParamG.pTPV_Normal.InfDepartamentos_Empleados = False
+				cParamG.SystemSettings.Departamentos_Empleados = False
+				cParamG.SystemSettings.InfDepartamentos_Empleados = False
 
-				cParamG.pTPV_Normal.DiferenciaPrecios = False
-				cParamG.pTPV_Normal.Opcion_Buscador = 1
+				cParamG.SystemSettings.DiferenciaPrecios = False
+				cParamG.SystemSettings.Opcion_Buscador = 1
 
-				cParamG.pTPV_Normal.Comisiones_Plus_Repartidores = False
-				cParamG.pTPV_Normal.Comisiones_Repartidores = False
+				cParamG.SystemSettings.Comisiones_Plus_Repartidores = False
+				cParamG.SystemSettings.Comisiones_Repartidores = False
 
-				cParamG.pTPV_Normal.Activar_Demo_Vending = False
-				cParamG.pTPV_Normal.Activar_Demo_Jalsavelnda = False
+				cParamG.SystemSettings.Activar_Demo_Vending = False
+				cParamG.SystemSettings.Activar_Demo_Jalsavelnda = False
 
-				cParamG.pTPV_Normal.Diseno_Reservas_Hosteleria = ""
+				cParamG.SystemSettings.Diseno_Reservas_Hosteleria = ""
 
-				cParamG.pTPV_Normal.LineasDetalle_CajonAutom = False
+				cParamG.SystemSettings.LineasDetalle_CajonAutom = False
 			End If
 
 			' Field 23 feeds both this value and Tiempo_Cierre_Mesas below.
-			cParamG.pTPV_Normal.Tiempo_Apertura_Mesas_Anterior = drFATS.CampoMinutosaHHMM(23)
-			cParamG.pTPV_Normal.Impresora_Informes = drFATS.CampoCodigo(8, 0)
-			cParamG.pTPV_Normal.Impresora_Cajon = drFATS.CampoCodigo(9, 0)
-			cParamG.pTPV_Normal.Informes_Codigo_Desc = drFATS.CampoDecimal(63, 0)
-			cParamG.pTPV_Normal.Hora_Informes = drFATS.CampoLogico(45)
-			cParamG.pTPV_Normal.Impresora_CintaControl = drFATS.CampoCodigo(12, 0)
-			cParamG.pTPV_Normal.Usar_ParamGeneral_ParamTerminal = drFATS.CampoDecimal(64, 0)
-			cParamG.pTPV_Normal.Numero_Cocina = 0
-			cParamG.pTPV_Normal.Agrupacion1 = drFATS.CampoString(60, 0)
-			cParamG.pTPV_Normal.Agrupacion2 = drFATS.CampoString(61, 0)
-			cParamG.pTPV_Normal.Agrupacion3 = drFATS.CampoString(62, 0)
-			cParamG.pTPV_Normal.Act_Stock_Recibir_Comunicaciones = drFATS.CampoLogico(46)
+			cParamG.SystemSettings.Tiempo_Apertura_Mesas_Anterior = drFATS.CampoMinutosaHHMM(23)
+			cParamG.SystemSettings.Impresora_Informes = drFATS.CampoCodigo(8, 0)
+			cParamG.SystemSettings.Impresora_Cajon = drFATS.CampoCodigo(9, 0)
+			cParamG.SystemSettings.Informes_Codigo_Desc = drFATS.CampoDecimal(63, 0)
+			cParamG.SystemSettings.Hora_Informes = drFATS.CampoLogico(45)
+			cParamG.SystemSettings.Impresora_CintaControl = drFATS.CampoCodigo(12, 0)
+			cParamG.SystemSettings.Usar_ParamGeneral_ParamTerminal = drFATS.CampoDecimal(64, 0)
+			cParamG.SystemSettings.Numero_Cocina = 0
+			cParamG.SystemSettings.Agrupacion1 = drFATS.CampoString(60, 0)
+			cParamG.SystemSettings.Agrupacion2 = drFATS.CampoString(61, 0)
+			cParamG.SystemSettings.Agrupacion3 = drFATS.CampoString(62, 0)
+			cParamG.SystemSettings.Act_Stock_Recibir_Comunicaciones = drFATS.CampoLogico(46)
 
 			' Always False here, and the loyalty loop below may turn it on. That loop must stay
 			' after this one, or this default would overwrite its result.
-			cParamG.pTPV_Normal.Activar_Fidelizacion = False
+			cParamG.SystemSettings.Activar_Fidelizacion = False
 
-			cParamG.pTPV_Normal.Num_Comanda_SDO = drFATS.CampoDecimal(7, 0)
-			cParamG.pTPV_Normal.Activar_Trazabilidad = False
+			cParamG.SystemSettings.Num_Comanda_SDO = drFATS.CampoDecimal(7, 0)
+			cParamG.SystemSettings.Activar_Trazabilidad = False
 
 			' Decimal counts come from the current application settings, not from the source.
-			cParamG.pTPV_Normal.Num_Decimales_Precio_Venta = zDecimales.PrecioParaTotal
-			cParamG.pTPV_Normal.Num_Decimales_Unidades_Venta = zDecimales.Uds
-			cParamG.pTPV_Normal.Plu_Entregas_Cta_Encargos = 0
-			cParamG.pTPV_Normal.Al_Cerrar_Dia_Con_Turno = 1
-			cParamG.pTPV_Normal.Al_Cerrar_Dia_Sin_Turno = 1
-			cParamG.pTPV_Normal.Tiempo_Cierre_Mesas = drFATS.CampoMinutosaHHMM(23)
-			cParamG.pTPV_Normal.Digitos_Numero_Cocina = 3
-			cParamG.pTPV_Normal.Omitir_Unid_Act_Almacen = False
-			cParamG.pTPV_Normal.Tipo_Control_Stock = 2
+			cParamG.SystemSettings.Num_Decimales_Precio_Venta = zDecimales.PrecioParaTotal
+			cParamG.SystemSettings.Num_Decimales_Unidades_Venta = zDecimales.Uds
+			cParamG.SystemSettings.Plu_Entregas_Cta_Encargos = 0
+			cParamG.SystemSettings.Al_Cerrar_Dia_Con_Turno = 1
+			cParamG.SystemSettings.Al_Cerrar_Dia_Sin_Turno = 1
+			cParamG.SystemSettings.Tiempo_Cierre_Mesas = drFATS.CampoMinutosaHHMM(23)
+			cParamG.SystemSettings.Digitos_Numero_Cocina = 3
+			cParamG.SystemSettings.Omitir_Unid_Act_Almacen = False
+			cParamG.SystemSettings.Tipo_Control_Stock = 2
 
-			cParamG.pTPV_Normal.AvisarEnTpv_StockNegativo = False
-			cParamG.pTPV_Normal.NoSumarImporteEnCaja_ValesRecibidos = False
+			cParamG.SystemSettings.AvisarEnTpv_StockNegativo = False
+			cParamG.SystemSettings.NoSumarImporteEnCaja_ValesRecibidos = False
 
-			cParamG.pTPV_Normal.Facturas_Rectificativas = False
-			cParamG.pTPV_Normal.Precio_Mitades_Fastfood = 1
-			cParamG.pTPV_Normal.Tipo_Oferta_SDO = 1
-			cParamG.pTPV_Normal.Tipo_Precio_Oferta = 0
-			cParamG.pTPV_Normal.Dto_Oferta = 0
-			cParamG.pTPV_Normal.Aplicar_OfertaSDO_En_Tickets = False
-			cParamG.pTPV_Normal.Usar_DirecTel_En_Comandas_SDO = False
-			cParamG.pTPV_Normal.UnificarClientesSDO = False
-			cParamG.pTPV_Normal.Abonos_Documentos = False
-			cParamG.pTPV_Normal.Activar_Trazabilidad = False
-			cParamG.pTPV_Normal.Punto_Verde_En_Compras = False
-			cParamG.pTPV_Normal.Punto_Verde_En_Ventas = False
-			cParamG.pTPV_Normal.PrecioCosteAlbaCompra_PorArticulo_PorAlmacen = 1
-			cParamG.pTPV_Normal.PrecioCosteBeneficio_PorArticulo_PorAlmacen = 1
-			cParamG.pTPV_Normal.SerieFacturacion_Por_Defecto = ""
-			cParamG.pTPV_Normal.NoHacerFacturasGestion_SiFechaSistemaDiferente = True
-			cParamG.pTPV_Normal.SerieCompras_Por_Defecto = ""
-			cParamG.pTPV_Normal.Activar_NumerosDeSerie = False
-			cParamG.pTPV_Normal.Numero_Consumiciones = 0
-			cParamG.pTPV_Normal.Tipo_Impresion_Informes = 1
-			cParamG.pTPV_Normal.CierreCentralizado_HoraInformes = False
-			cParamG.pTPV_Normal.CierreCentralizado_ImpresionDINA4 = False
-			cParamG.pTPV_Normal.CierreCentralizado_ImpresoraInformes = 0
-			cParamG.pTPV_Normal.CierreCentralizado_ListarInformesPor = 1
+			cParamG.SystemSettings.Facturas_Rectificativas = False
+			cParamG.SystemSettings.Precio_Mitades_Fastfood = 1
+			cParamG.SystemSettings.Tipo_Oferta_SDO = 1
+			cParamG.SystemSettings.Tipo_Precio_Oferta = 0
+			cParamG.SystemSettings.Dto_Oferta = 0
+			cParamG.SystemSettings.Aplicar_OfertaSDO_En_Tickets = False
+			cParamG.SystemSettings.Usar_DirecTel_En_Comandas_SDO = False
+			cParamG.SystemSettings.UnificarClientesSDO = False
+			cParamG.SystemSettings.Abonos_Documentos = False
+			cParamG.SystemSettings.Activar_Trazabilidad = False
+			cParamG.SystemSettings.Punto_Verde_En_Compras = False
+			cParamG.SystemSettings.Punto_Verde_En_Ventas = False
+			cParamG.SystemSettings.PrecioCosteAlbaCompra_PorArticulo_PorAlmacen = 1
+			cParamG.SystemSettings.PrecioCosteBeneficio_PorArticulo_PorAlmacen = 1
+			cParamG.SystemSettings.SerieFacturacion_Por_Defecto = ""
+			cParamG.SystemSettings.NoHacerFacturasGestion_SiFechaSistemaDiferente = True
+			cParamG.SystemSettings.SerieCompras_Por_Defecto = ""
+			cParamG.SystemSettings.Activar_NumerosDeSerie = False
+			cParamG.SystemSettings.Numero_Consumiciones = 0
+			cParamG.SystemSettings.Tipo_Impresion_Informes = 1
+			cParamG.SystemSettings.CierreCentralizado_HoraInformes = False
+			cParamG.SystemSettings.CierreCentralizado_ImpresionDINA4 = False
+			cParamG.SystemSettings.CierreCentralizado_ImpresoraInformes = 0
+			cParamG.SystemSettings.CierreCentralizado_ListarInformesPor = 1
 
-			cParamG.pTPV_Normal.Suplementos = False
-			cParamG.pTPV_Normal.Aperturas_Cajon = False
-			cParamG.pTPV_Normal.Proporciones = False
-			cParamG.pTPV_Normal.Margenes = False
-			cParamG.pTPV_Normal.Doc_Empleado_Resumido = False
-			cParamG.pTPV_Normal.Consumiciones = False
-			cParamG.pTPV_Normal.Entradas_RelacionesPublicas = False
-			cParamG.pTPV_Normal.Opc_Consumiciones = False
-			cParamG.pTPV_Normal.Visualizar_Coste_EnVenta = True
-			cParamG.pTPV_Normal.Visualizar_Beneficio_EnVenta = True
-			cParamG.pTPV_Normal.Visualizar_Unidades_EnComprobacionStock = True
-			cParamG.pTPV_Normal.Avisar_Salida_Handy = 0
-			cParamG.pTPV_Normal.Control_Acceso_Clientes = False
-			cParamG.pTPV_Normal.Plus_Productos_Servicios = False
-			cParamG.pTPV_Normal.Productos_Servicios_Empleados = False
-			cParamG.pTPV_Normal.Exportar_ComprobacionStock = 0
-			cParamG.pTPV_Normal.Detalle_PlusTyC = False
-			cParamG.pTPV_Normal.IvaAbonos = False
-			cParamG.pTPV_Normal.CajaTerminales = False
-			cParamG.pTPV_Normal.Activar_Idiomas_EnDocumentos = False
-			cParamG.pTPV_Normal.NoVerderBonos_SinClienteAsignado = False
-			cParamG.pTPV_Normal.MultiCajon = 0
+			cParamG.SystemSettings.Suplementos = False
+			cParamG.SystemSettings.Aperturas_Cajon = False
+			cParamG.SystemSettings.Proporciones = False
+			cParamG.SystemSettings.Margenes = False
+			cParamG.SystemSettings.Doc_Empleado_Resumido = False
+			cParamG.SystemSettings.Consumiciones = False
+			cParamG.SystemSettings.Entradas_RelacionesPublicas = False
+			cParamG.SystemSettings.Opc_Consumiciones = False
+			cParamG.SystemSettings.Visualizar_Coste_EnVenta = True
+			cParamG.SystemSettings.Visualizar_Beneficio_EnVenta = True
+			cParamG.SystemSettings.Visualizar_Unidades_EnComprobacionStock = True
+			cParamG.SystemSettings.Avisar_Salida_Handy = 0
+			cParamG.SystemSettings.Control_Acceso_Clientes = False
+			cParamG.SystemSettings.Plus_Productos_Servicios = False
+			cParamG.SystemSettings.Productos_Servicios_Empleados = False
+			cParamG.SystemSettings.Exportar_ComprobacionStock = 0
+			cParamG.SystemSettings.Detalle_PlusTyC = False
+			cParamG.SystemSettings.IvaAbonos = False
+			cParamG.SystemSettings.CajaTerminales = False
+			cParamG.SystemSettings.Activar_Idiomas_EnDocumentos = False
+			cParamG.SystemSettings.NoVerderBonos_SinClienteAsignado = False
+			cParamG.SystemSettings.MultiCajon = 0
 
-			cParamG.pTPV_Normal.EntradaCiegaAlbaC = False
+			cParamG.SystemSettings.EntradaCiegaAlbaC = False
 
-			cParamG.pTPV_Normal.PedirFechaEncargosPan = False
-			cParamG.pTPV_Normal.Descripcion_ACuenta = "A CTA."
-			cParamG.pTPV_Normal.EnPlus_HeredarColorDepar = False
-			cParamG.pTPV_Normal.Traspasos = False
-			cParamG.pTPV_Normal.Traspasos_Mesas = False
-			cParamG.pTPV_Normal.Color_Tecla_Base = 13032164
-			cParamG.pTPV_Normal.Color_Tecla_Texto = 2171169
-			cParamG.pTPV_Normal.NoAbrirCaja_SiFechaSiatemaDiferente = True
-			cParamG.pTPV_Normal.EmpleadosCierres = False
-			cParamG.pTPV_Normal.PreguntarEnviarEmail_AlCrearCliente_Pel = False
-			cParamG.pTPV_Normal.EnSeparacionDeMesas_Tpv = 0
+			cParamG.SystemSettings.PedirFechaEncargosPan = False
+			cParamG.SystemSettings.Descripcion_ACuenta = "A CTA."
+			cParamG.SystemSettings.EnPlus_HeredarColorDepar = False
+			cParamG.SystemSettings.Traspasos = False
+			cParamG.SystemSettings.Traspasos_Mesas = False
+			cParamG.SystemSettings.Color_Tecla_Base = 13032164
+			cParamG.SystemSettings.Color_Tecla_Texto = 2171169
+			cParamG.SystemSettings.NoAbrirCaja_SiFechaSiatemaDiferente = True
+			cParamG.SystemSettings.EmpleadosCierres = False
+			cParamG.SystemSettings.PreguntarEnviarEmail_AlCrearCliente_Pel = False
+			cParamG.SystemSettings.EnSeparacionDeMesas_Tpv = 0
 
-			cParamG.pTPV_Normal.EnDivisionDeMesas_Tpv = 0
+			cParamG.SystemSettings.EnDivisionDeMesas_Tpv = 0
 
-			cParamG.pTPV_Normal.ActivarReservas = 1
-			cParamG.pTPV_Normal.Opciones_NumeracionInformes = 0
-			cParamG.pTPV_Normal.NumeroReferenciaAnulaciones = 0
+			cParamG.SystemSettings.ActivarReservas = 1
+			cParamG.SystemSettings.Opciones_NumeracionInformes = 0
+			cParamG.SystemSettings.NumeroReferenciaAnulaciones = 0
 
 			'Parámetros de Comunicaciones
-			cParamG.pTPV_Normal.Sincronizacion_Activar = False
-			cParamG.pTPV_Normal.Sincronizacion_IDBaseDatos = ""
-			cParamG.pTPV_Normal.Sincronizacion_IPAgenteRemoto = ""
-			cParamG.pTPV_Normal.Sincronizacion_NombreMaquinaAgente = ""
-			cParamG.pTPV_Normal.Sincronizacion_PuertoAgenteRemoto = 9022
-			cParamG.pTPV_Normal.Sincronizacion_TokenAcceso = ""
-			cParamG.pTPV_Normal.Sincronizacion_IntervaloEnvio = 0
-			cParamG.pTPV_Normal.Sincronizacion_IntervaloRecepcion = 0
-			cParamG.pTPV_Normal.Sincronizacion_DescripcionBD = ""
+			cParamG.SystemSettings.Sincronizacion_Activar = False
+			cParamG.SystemSettings.Sincronizacion_IDBaseDatos = ""
+			cParamG.SystemSettings.Sincronizacion_IPAgenteRemoto = ""
+			cParamG.SystemSettings.Sincronizacion_NombreMaquinaAgente = ""
+			cParamG.SystemSettings.Sincronizacion_PuertoAgenteRemoto = 9022
+			cParamG.SystemSettings.Sincronizacion_TokenAcceso = ""
+			cParamG.SystemSettings.Sincronizacion_IntervaloEnvio = 0
+			cParamG.SystemSettings.Sincronizacion_IntervaloRecepcion = 0
+			cParamG.SystemSettings.Sincronizacion_DescripcionBD = ""
 
 
-			cParamG.pTPV_Normal.NumComandaWeblink = 0
-			cParamG.pTPV_Normal.ControlFiscalActivo = False
-			cParamG.pTPV_Normal.ControlFiscalTipo = 0
-			cParamG.pTPV_Normal.NIF_EmisorPorDefecto = ""
+			cParamG.SystemSettings.NumComandaWeblink = 0
+			cParamG.SystemSettings.ControlFiscalActivo = False
+			cParamG.SystemSettings.ControlFiscalTipo = 0
+			cParamG.SystemSettings.NIF_EmisorPorDefecto = ""
 
 			' cParamDatosInformes is shared by every row, so these calls run once per general
 			' parameter row on the same object.
@@ -399,16 +399,16 @@ Partial Public Class ArticleImporter
 			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Menus, False)
 			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.FastFood, False)
 
-			cParamG.pTPV_Normal.NuevaNumeracionInformes = cParamDatosInformes.NumeracionInformes
-			cParamG.pTPV_Normal.NuevaConfigInformes = cParamConfigInformes.ConfigInformes
+			cParamG.SystemSettings.NuevaNumeracionInformes = cParamDatosInformes.NumeracionInformes
+			cParamG.SystemSettings.NuevaConfigInformes = cParamConfigInformes.ConfigInformes
 
-			cParamG.pTPV_Normal.ImporteMaximoFacturarComanda = 0
+			cParamG.SystemSettings.ImporteMaximoFacturarComanda = 0
 
 			' When a save fails with at least one column in error, one line is logged for the
 			' whole record and the loop is left. The import then moves on to the next row instead
 			' of returning.
 			While cParamG.Grabar(False, True, True, True) = False
-				For Each drColumn As DataColumn In cParamG.pTPV_Normal.GetColumnsInError
+				For Each drColumn As DataColumn In cParamG.SystemSettings.GetColumnsInError
 					Dim sColumna As String = drColumn.ColumnName
 					AddLog("Parametros Generales " & drFATS.CampoCodigo(1, 0) & " no generados", 2)
 					Exit While
@@ -435,7 +435,7 @@ Partial Public Class ArticleImporter
 			' processed.
 			If drFATS.CampoLogico(39) = True Then
 				If cParamG.Leer(1) = True Then
-					cParamG.pTPV_Normal.Activar_Fidelizacion = True
+					cParamG.SystemSettings.Activar_Fidelizacion = True
 					If cParamG.Grabar(False, True, True, True) = False Then
 						Return cParamG.CadenaExcepcion
 					End If

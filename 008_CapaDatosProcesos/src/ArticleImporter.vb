@@ -102,169 +102,169 @@ Partial Public Class ArticleImporter
                     ' filled after this call.
                     NuevoCamarero.Nuevo(dfatsCamarero.CampoCodigo(1, 0L))
 
-                    NuevoCamarero.dr.Nombre = dfatsCamarero.CampoString(3, 0)
-                    NuevoCamarero.dr.Direccion = dfatsCamarero.CampoString(6, 0)
-                    NuevoCamarero.dr.Poblacion = dfatsCamarero.CampoString(7, 0)
-                    NuevoCamarero.dr.Nif = dfatsCamarero.CampoString(8, 0)
-                    NuevoCamarero.dr.Tel_Fijo = dfatsCamarero.CampoString(9, 0)
-                    NuevoCamarero.dr.Tipo_Comision = dfatsCamarero.CampoDecimal(4, 0D)
+                    NuevoCamarero.EmployeeRow.Nombre = dfatsCamarero.CampoString(3, 0)
+                    NuevoCamarero.EmployeeRow.Direccion = dfatsCamarero.CampoString(6, 0)
+                    NuevoCamarero.EmployeeRow.Poblacion = dfatsCamarero.CampoString(7, 0)
+                    NuevoCamarero.EmployeeRow.Nif = dfatsCamarero.CampoString(8, 0)
+                    NuevoCamarero.EmployeeRow.Tel_Fijo = dfatsCamarero.CampoString(9, 0)
+                    NuevoCamarero.EmployeeRow.Tipo_Comision = dfatsCamarero.CampoDecimal(4, 0D)
                     '---------------------------------
 
                     If No_Se_Carga_Presencia Then
 
                         ' Without the FATS employee table there is nothing to look up, so every
                         ' employee gets the generic type.
-                        NuevoCamarero.dr.Tipo_Empleado = 99D
+                        NuevoCamarero.EmployeeRow.Tipo_Empleado = 99D
                     Else
 
                         'Buscar código Tipo
-                        NuevoCamarero.dr.Tipo_Empleado = 99D
+                        NuevoCamarero.EmployeeRow.Tipo_Empleado = 99D
                         ' Single quotes are doubled so the code stays valid inside the DataTable
                         ' filter literal. If several rows match, the last one wins. If none match,
                         ' the type stays 99.
                         For Each Fila_Empleados In Tabla_EmpleadosFats.Select("C1='" & dfatsCamarero.CampoString(13, 0).Replace("'", "''") & "'")
-                            NuevoCamarero.dr.Tipo_Empleado = CDec(Fila_Empleados.Item("C16"))
+                            NuevoCamarero.EmployeeRow.Tipo_Empleado = CDec(Fila_Empleados.Item("C16"))
                         Next
 
 
                     End If
                     '---------------------------------
 
-                    NuevoCamarero.dr.PassWord = dfatsCamarero.CampoString(11, 0)
+                    NuevoCamarero.EmployeeRow.PassWord = dfatsCamarero.CampoString(11, 0)
                     ' Field 12 drives both the sales and the presence password flags.
-                    NuevoCamarero.dr.Activar_PassWord = dfatsCamarero.CampoLogico(12)
-                    NuevoCamarero.dr.Activar_passWord_Presencia = dfatsCamarero.CampoLogico(12)
-                    NuevoCamarero.dr.Con_Presencia = dfatsCamarero.CampoLogico(14)
-                    NuevoCamarero.dr.Zurdo = dfatsCamarero.CampoLogico(15)
-                    NuevoCamarero.dr.Codigo_Pulsera = ""
-                    NuevoCamarero.dr.Ruta_Grafico = ""
-                    NuevoCamarero.dr.Nombre_Abrev1 = ""
-                    NuevoCamarero.dr.Nombre_Abrev2 = ""
-                    NuevoCamarero.dr.Opc_AnularLinea = False
-                    NuevoCamarero.dr.Opc_DtoLinea = False
-                    NuevoCamarero.dr.Opc_Cobros = False
-                    NuevoCamarero.dr.Opc_OtrasOpciones = False
-                    NuevoCamarero.dr.Opc_TicketsFactura = False
-                    NuevoCamarero.dr.Opc_TraspasoMesas = False
-                    NuevoCamarero.dr.Opc_BorrarTicket = False
-                    NuevoCamarero.dr.Opc_Invitacion = False
-                    NuevoCamarero.dr.Opc_Dto = False
-                    NuevoCamarero.dr.Opc_Propina = False
-                    NuevoCamarero.dr.Opc_Cajon = False
-                    NuevoCamarero.dr.Opc_TransferenciaPago = False
-                    NuevoCamarero.dr.Opc_RepetirTicket = False
-                    NuevoCamarero.dr.Opc_Caja = False
-                    NuevoCamarero.dr.Opc_Personal = False
-                    NuevoCamarero.dr.Opc_AbonoTicket = False
-                    NuevoCamarero.dr.Opc_Utilidades = False
-                    NuevoCamarero.dr.Opc_Precio = False
-                    NuevoCamarero.dr.Opc_Comprobante = False
-                    NuevoCamarero.dr.Opc_DividirFactura = False
-                    NuevoCamarero.dr.Opc_Regalo = False
-                    NuevoCamarero.dr.Opc_SepararFacturas = False
-                    NuevoCamarero.dr.Supervisor = True
-                    NuevoCamarero.dr.Opc_AbonoPorLinea = False
-                    NuevoCamarero.dr.Opc_AnularLineaCocina = False
-                    NuevoCamarero.dr.Opc_VariarUniEnviadasCocina = False
-                    NuevoCamarero.dr.Opc_ModificarPrecio = False
-                    NuevoCamarero.dr.Opc_ConsultaSaldo = False
-                    NuevoCamarero.dr.Opc_CargaTarjeta = False
-                    NuevoCamarero.dr.Opc_Encargos = False
-                    NuevoCamarero.dr.Codigo_Postal = ""
-                    NuevoCamarero.dr.Tel_Movil = ""
-                    NuevoCamarero.dr.E_Mail = ""
-                    NuevoCamarero.dr.Opc_Recargo = False
-                    NuevoCamarero.dr.Opc_Reservas = False
-                    NuevoCamarero.dr.Opc_VerBorrarCaja = False
-                    NuevoCamarero.dr.Opc_Informes = False
-                    NuevoCamarero.dr.Opc_ConsultaDocumentos = False
-                    NuevoCamarero.dr.Opc_ApuntesCaja = False
-                    NuevoCamarero.dr.Opc_Cierres = False
-                    NuevoCamarero.dr.Opc_Arqueo = False
-                    NuevoCamarero.dr.Opc_ImpArqueoCiego = False
-                    NuevoCamarero.dr.Opc_ImpArqueoGeneral = False
-                    NuevoCamarero.dr.Opc_ImpArqueoSimple = False
-                    NuevoCamarero.dr.Opc_ImpArqueoUnaSolaVez = False
-                    NuevoCamarero.dr.Opc_CerrarTurno = False
-                    NuevoCamarero.dr.Opc_CerrarDia = False
-                    NuevoCamarero.dr.Opc_ConfInformesAut = False
-                    NuevoCamarero.dr.Opc_LiquidacionCamareros = False
-                    NuevoCamarero.dr.Opc_ConceptosCaja = False
-                    NuevoCamarero.dr.Opc_EnvioSMS = False
-                    NuevoCamarero.dr.Opc_Deposito = False
-                    NuevoCamarero.dr.Opc_CajonEnCaja = False
-                    NuevoCamarero.dr.Opc_AnularApunte = False
-                    NuevoCamarero.dr.Opc_NoBorrar_SiComprobante = False
-                    NuevoCamarero.dr.Opc_AnularLineaComandaAparcada = False
-                    NuevoCamarero.dr.Opc_VariarUniComprobante = False
-                    NuevoCamarero.dr.Opc_Fra_Rectificativas = False
-                    NuevoCamarero.dr.Empleado_Vendedor = True
-                    NuevoCamarero.dr.Supervisor_CP = False
-                    NuevoCamarero.dr.Observaciones = ""
+                    NuevoCamarero.EmployeeRow.Activar_PassWord = dfatsCamarero.CampoLogico(12)
+                    NuevoCamarero.EmployeeRow.Activar_passWord_Presencia = dfatsCamarero.CampoLogico(12)
+                    NuevoCamarero.EmployeeRow.Con_Presencia = dfatsCamarero.CampoLogico(14)
+                    NuevoCamarero.EmployeeRow.Zurdo = dfatsCamarero.CampoLogico(15)
+                    NuevoCamarero.EmployeeRow.Codigo_Pulsera = ""
+                    NuevoCamarero.EmployeeRow.Ruta_Grafico = ""
+                    NuevoCamarero.EmployeeRow.Nombre_Abrev1 = ""
+                    NuevoCamarero.EmployeeRow.Nombre_Abrev2 = ""
+                    NuevoCamarero.EmployeeRow.Opc_AnularLinea = False
+                    NuevoCamarero.EmployeeRow.Opc_DtoLinea = False
+                    NuevoCamarero.EmployeeRow.Opc_Cobros = False
+                    NuevoCamarero.EmployeeRow.Opc_OtrasOpciones = False
+                    NuevoCamarero.EmployeeRow.Opc_TicketsFactura = False
+                    NuevoCamarero.EmployeeRow.Opc_TraspasoMesas = False
+                    NuevoCamarero.EmployeeRow.Opc_BorrarTicket = False
+                    NuevoCamarero.EmployeeRow.Opc_Invitacion = False
+                    NuevoCamarero.EmployeeRow.Opc_Dto = False
+                    NuevoCamarero.EmployeeRow.Opc_Propina = False
+                    NuevoCamarero.EmployeeRow.Opc_Cajon = False
+                    NuevoCamarero.EmployeeRow.Opc_TransferenciaPago = False
+                    NuevoCamarero.EmployeeRow.Opc_RepetirTicket = False
+                    NuevoCamarero.EmployeeRow.Opc_Caja = False
+                    NuevoCamarero.EmployeeRow.Opc_Personal = False
+                    NuevoCamarero.EmployeeRow.Opc_AbonoTicket = False
+                    NuevoCamarero.EmployeeRow.Opc_Utilidades = False
+                    NuevoCamarero.EmployeeRow.Opc_Precio = False
+                    NuevoCamarero.EmployeeRow.Opc_Comprobante = False
+                    NuevoCamarero.EmployeeRow.Opc_DividirFactura = False
+                    NuevoCamarero.EmployeeRow.Opc_Regalo = False
+                    NuevoCamarero.EmployeeRow.Opc_SepararFacturas = False
+                    NuevoCamarero.EmployeeRow.Supervisor = True
+                    NuevoCamarero.EmployeeRow.Opc_AbonoPorLinea = False
+                    NuevoCamarero.EmployeeRow.Opc_AnularLineaCocina = False
+                    NuevoCamarero.EmployeeRow.Opc_VariarUniEnviadasCocina = False
+                    NuevoCamarero.EmployeeRow.Opc_ModificarPrecio = False
+                    NuevoCamarero.EmployeeRow.Opc_ConsultaSaldo = False
+                    NuevoCamarero.EmployeeRow.Opc_CargaTarjeta = False
+                    NuevoCamarero.EmployeeRow.Opc_Encargos = False
+                    NuevoCamarero.EmployeeRow.Codigo_Postal = ""
+                    NuevoCamarero.EmployeeRow.Tel_Movil = ""
+                    NuevoCamarero.EmployeeRow.E_Mail = ""
+                    NuevoCamarero.EmployeeRow.Opc_Recargo = False
+                    NuevoCamarero.EmployeeRow.Opc_Reservas = False
+                    NuevoCamarero.EmployeeRow.Opc_VerBorrarCaja = False
+                    NuevoCamarero.EmployeeRow.Opc_Informes = False
+                    NuevoCamarero.EmployeeRow.Opc_ConsultaDocumentos = False
+                    NuevoCamarero.EmployeeRow.Opc_ApuntesCaja = False
+                    NuevoCamarero.EmployeeRow.Opc_Cierres = False
+                    NuevoCamarero.EmployeeRow.Opc_Arqueo = False
+                    NuevoCamarero.EmployeeRow.Opc_ImpArqueoCiego = False
+                    NuevoCamarero.EmployeeRow.Opc_ImpArqueoGeneral = False
+                    NuevoCamarero.EmployeeRow.Opc_ImpArqueoSimple = False
+                    NuevoCamarero.EmployeeRow.Opc_ImpArqueoUnaSolaVez = False
+                    NuevoCamarero.EmployeeRow.Opc_CerrarTurno = False
+                    NuevoCamarero.EmployeeRow.Opc_CerrarDia = False
+                    NuevoCamarero.EmployeeRow.Opc_ConfInformesAut = False
+                    NuevoCamarero.EmployeeRow.Opc_LiquidacionCamareros = False
+                    NuevoCamarero.EmployeeRow.Opc_ConceptosCaja = False
+                    NuevoCamarero.EmployeeRow.Opc_EnvioSMS = False
+                    NuevoCamarero.EmployeeRow.Opc_Deposito = False
+                    NuevoCamarero.EmployeeRow.Opc_CajonEnCaja = False
+                    NuevoCamarero.EmployeeRow.Opc_AnularApunte = False
+                    NuevoCamarero.EmployeeRow.Opc_NoBorrar_SiComprobante = False
+                    NuevoCamarero.EmployeeRow.Opc_AnularLineaComandaAparcada = False
+                    NuevoCamarero.EmployeeRow.Opc_VariarUniComprobante = False
+                    NuevoCamarero.EmployeeRow.Opc_Fra_Rectificativas = False
+                    NuevoCamarero.EmployeeRow.Empleado_Vendedor = True
+                    NuevoCamarero.EmployeeRow.Supervisor_CP = False
+                    NuevoCamarero.EmployeeRow.Observaciones = ""
                     '
-                    NuevoCamarero.dr.Handy_Modif_Precio = False
-                    NuevoCamarero.dr.Handy_Unidades_Negativas = False
-                    NuevoCamarero.dr.Handy_Anular_Linea_Envio_Cocina = False
-                    NuevoCamarero.dr.Handy_VariarUniEnviadasCocina = False
-                    NuevoCamarero.dr.Handy_Anular_Linea = False
-                    NuevoCamarero.dr.Handy_Traspaso_Mesas = False
-                    NuevoCamarero.dr.Handy_Invitacion = False
-                    NuevoCamarero.dr.Handy_Anular_Linea_Comprobante = False
-                    NuevoCamarero.dr.Handy_AnularLineaComandaAparcada = False
-                    NuevoCamarero.dr.Handy_VariarUniComprobante = False
-                    NuevoCamarero.dr.Handy_Emitir_Ticket = False
-                    NuevoCamarero.dr.Handy_Emitir_Comprobante = False
+                    NuevoCamarero.EmployeeRow.Handy_Modif_Precio = False
+                    NuevoCamarero.EmployeeRow.Handy_Unidades_Negativas = False
+                    NuevoCamarero.EmployeeRow.Handy_Anular_Linea_Envio_Cocina = False
+                    NuevoCamarero.EmployeeRow.Handy_VariarUniEnviadasCocina = False
+                    NuevoCamarero.EmployeeRow.Handy_Anular_Linea = False
+                    NuevoCamarero.EmployeeRow.Handy_Traspaso_Mesas = False
+                    NuevoCamarero.EmployeeRow.Handy_Invitacion = False
+                    NuevoCamarero.EmployeeRow.Handy_Anular_Linea_Comprobante = False
+                    NuevoCamarero.EmployeeRow.Handy_AnularLineaComandaAparcada = False
+                    NuevoCamarero.EmployeeRow.Handy_VariarUniComprobante = False
+                    NuevoCamarero.EmployeeRow.Handy_Emitir_Ticket = False
+                    NuevoCamarero.EmployeeRow.Handy_Emitir_Comprobante = False
                     '
-                    NuevoCamarero.dr.Acceso_Informes = True
-                    NuevoCamarero.dr.RestriccCambioFechaInf = False
-                    NuevoCamarero.dr.Opc_Cierres_Centralizados = False
-                    NuevoCamarero.dr.Opc_InformesAutomaticos = False
-                    NuevoCamarero.dr.Opc_Planning = False
-                    NuevoCamarero.dr.Opc_Rtf_FichasTecnicas = False
-                    NuevoCamarero.dr.Handy_P1_P5 = False
-                    NuevoCamarero.dr.Handy_SepararComanda = False
-                    NuevoCamarero.dr.Opc_UtilidadExterna = False
+                    NuevoCamarero.EmployeeRow.Acceso_Informes = True
+                    NuevoCamarero.EmployeeRow.RestriccCambioFechaInf = False
+                    NuevoCamarero.EmployeeRow.Opc_Cierres_Centralizados = False
+                    NuevoCamarero.EmployeeRow.Opc_InformesAutomaticos = False
+                    NuevoCamarero.EmployeeRow.Opc_Planning = False
+                    NuevoCamarero.EmployeeRow.Opc_Rtf_FichasTecnicas = False
+                    NuevoCamarero.EmployeeRow.Handy_P1_P5 = False
+                    NuevoCamarero.EmployeeRow.Handy_SepararComanda = False
+                    NuevoCamarero.EmployeeRow.Opc_UtilidadExterna = False
                     '
-                    NuevoCamarero.dr.Opc_ModifArqueoUnaVez = False
-                    NuevoCamarero.dr.Opc_DesconexionHandys = False
-                    NuevoCamarero.dr.Opc_VariarPrecioComprobante = False
-                    NuevoCamarero.dr.Handy_VariarPrecioComprobante = False
+                    NuevoCamarero.EmployeeRow.Opc_ModifArqueoUnaVez = False
+                    NuevoCamarero.EmployeeRow.Opc_DesconexionHandys = False
+                    NuevoCamarero.EmployeeRow.Opc_VariarPrecioComprobante = False
+                    NuevoCamarero.EmployeeRow.Handy_VariarPrecioComprobante = False
                     '
-                    NuevoCamarero.dr.Impresora_Cajon = 0
-                    NuevoCamarero.dr.Permiso_Para_Modificar_CP = False
-                    NuevoCamarero.dr.Opc_BorradorConsumiciones = False
-                    NuevoCamarero.dr.Opc_BorradorGuardarropa = False
+                    NuevoCamarero.EmployeeRow.Impresora_Cajon = 0
+                    NuevoCamarero.EmployeeRow.Permiso_Para_Modificar_CP = False
+                    NuevoCamarero.EmployeeRow.Opc_BorradorConsumiciones = False
+                    NuevoCamarero.EmployeeRow.Opc_BorradorGuardarropa = False
                     '
-                    NuevoCamarero.dr.Handy_Anular_SubLineaComandaAparcada = False
-                    NuevoCamarero.dr.Handy_Anular_SubLineaEmisionComprobante = False
-                    NuevoCamarero.dr.Handy_Anular_SubLineaEnviadaCocina = False
-                    NuevoCamarero.dr.Opc_Anular_SubLineaComandaAparcada = False
-                    NuevoCamarero.dr.Opc_Anular_SubLineaEmisionComprobante = False
-                    NuevoCamarero.dr.Opc_Anular_SubLineaEnviadaCocina = False
-                    NuevoCamarero.dr.Opc_ReabrirTurnos = False
-                    NuevoCamarero.dr.Opc_ModificarClientes = False
-                    NuevoCamarero.dr.Opc_EstadisticaVentas = False
+                    NuevoCamarero.EmployeeRow.Handy_Anular_SubLineaComandaAparcada = False
+                    NuevoCamarero.EmployeeRow.Handy_Anular_SubLineaEmisionComprobante = False
+                    NuevoCamarero.EmployeeRow.Handy_Anular_SubLineaEnviadaCocina = False
+                    NuevoCamarero.EmployeeRow.Opc_Anular_SubLineaComandaAparcada = False
+                    NuevoCamarero.EmployeeRow.Opc_Anular_SubLineaEmisionComprobante = False
+                    NuevoCamarero.EmployeeRow.Opc_Anular_SubLineaEnviadaCocina = False
+                    NuevoCamarero.EmployeeRow.Opc_ReabrirTurnos = False
+                    NuevoCamarero.EmployeeRow.Opc_ModificarClientes = False
+                    NuevoCamarero.EmployeeRow.Opc_EstadisticaVentas = False
                     '
-                    NuevoCamarero.dr.TipoJornada_CP = 1
-                    NuevoCamarero.dr.Horas_LunesCP = 0
-                    NuevoCamarero.dr.Horas_MartesCP = 0
-                    NuevoCamarero.dr.Horas_MiercolesCP = 0
-                    NuevoCamarero.dr.Horas_JuevesCP = 0
-                    NuevoCamarero.dr.Horas_ViernesCP = 0
-                    NuevoCamarero.dr.Horas_SabadoCP = 0
-                    NuevoCamarero.dr.Horas_DomingoCP = 0
+                    NuevoCamarero.EmployeeRow.TipoJornada_CP = 1
+                    NuevoCamarero.EmployeeRow.Horas_LunesCP = 0
+                    NuevoCamarero.EmployeeRow.Horas_MartesCP = 0
+                    NuevoCamarero.EmployeeRow.Horas_MiercolesCP = 0
+                    NuevoCamarero.EmployeeRow.Horas_JuevesCP = 0
+                    NuevoCamarero.EmployeeRow.Horas_ViernesCP = 0
+                    NuevoCamarero.EmployeeRow.Horas_SabadoCP = 0
+                    NuevoCamarero.EmployeeRow.Horas_DomingoCP = 0
                     ' The total is 0 to match the daily hours above, which are all 0.
-                    NuevoCamarero.dr.TotalHoras = 0
+                    NuevoCamarero.EmployeeRow.TotalHoras = 0
                     '-----------------------------------------
-                    NuevoCamarero.dr.HorasPactadas_LuneasCP = 0
-                    NuevoCamarero.dr.HorasPactadas_MartesCP = 0
-                    NuevoCamarero.dr.HorasPactadas_MiercolesCP = 0
-                    NuevoCamarero.dr.HorasPactadas_JuevesCP = 0
-                    NuevoCamarero.dr.HorasPactadas_ViernesCP = 0
-                    NuevoCamarero.dr.HorasPactadas_SabadoCP = 0
-                    NuevoCamarero.dr.HorasPactadas_DomingoCP = 0
+                    NuevoCamarero.EmployeeRow.HorasPactadas_LuneasCP = 0
+                    NuevoCamarero.EmployeeRow.HorasPactadas_MartesCP = 0
+                    NuevoCamarero.EmployeeRow.HorasPactadas_MiercolesCP = 0
+                    NuevoCamarero.EmployeeRow.HorasPactadas_JuevesCP = 0
+                    NuevoCamarero.EmployeeRow.HorasPactadas_ViernesCP = 0
+                    NuevoCamarero.EmployeeRow.HorasPactadas_SabadoCP = 0
+                    NuevoCamarero.EmployeeRow.HorasPactadas_DomingoCP = 0
                     ' The total is 0 to match the agreed daily hours above, which are all 0.
-                    NuevoCamarero.dr.TotalHorasParciales = 0
+                    NuevoCamarero.EmployeeRow.TotalHorasParciales = 0
 
                     '
                     Permisos.EstablecerValor(CType(1, SyncOptionsCKind), False)
@@ -278,20 +278,20 @@ Partial Public Class ArticleImporter
                     Permisos.EstablecerValor(CType(9, SyncOptionsCKind), False)
                     ' The label is read only after all nine kinds are set, so it holds this
                     ' employee's values.
-                    NuevoCamarero.dr.NuevosPermisos = Permisos.Label
+                    NuevoCamarero.EmployeeRow.NuevosPermisos = Permisos.Label
                     '...........................................................................................
-                    NuevoCamarero.dr.PerfilInformes = 0
-                    NuevoCamarero.dr.SoloInformesDelPerfil = False
-                    NuevoCamarero.dr.SoloAccesoInformesBackOfficeWeb = False
-                    NuevoCamarero.dr.Inicio_Cta_IBAN = ""
-                    NuevoCamarero.dr.Cuenta_Corriente = ""
-                    NuevoCamarero.dr.BIC = ""
+                    NuevoCamarero.EmployeeRow.PerfilInformes = 0
+                    NuevoCamarero.EmployeeRow.SoloInformesDelPerfil = False
+                    NuevoCamarero.EmployeeRow.SoloAccesoInformesBackOfficeWeb = False
+                    NuevoCamarero.EmployeeRow.Inicio_Cta_IBAN = ""
+                    NuevoCamarero.EmployeeRow.Cuenta_Corriente = ""
+                    NuevoCamarero.EmployeeRow.BIC = ""
                     ' Copies Nombre, so this must stay after Nombre is set from field 3.
-                    NuevoCamarero.dr.Nombre_ListadosControlPresencia = NuevoCamarero.dr.Nombre
-                    NuevoCamarero.dr.CodigoEmpleado_Timenet = ""
-                    NuevoCamarero.dr.Nexus_StaffId = 0
-                    NuevoCamarero.dr.Nexus_StaffName = ""
-                    NuevoCamarero.dr.Nexus_StaffReviewsURL = ""
+                    NuevoCamarero.EmployeeRow.Nombre_ListadosControlPresencia = NuevoCamarero.EmployeeRow.Nombre
+                    NuevoCamarero.EmployeeRow.CodigoEmpleado_Timenet = ""
+                    NuevoCamarero.EmployeeRow.Nexus_StaffId = 0
+                    NuevoCamarero.EmployeeRow.Nexus_StaffName = ""
+                    NuevoCamarero.EmployeeRow.Nexus_StaffReviewsURL = ""
 
                     '---------------------------------
 
@@ -301,12 +301,12 @@ Partial Public Class ArticleImporter
                         ' A failed save with no column marked in error cannot be corrected here,
                         ' so the whole import stops and returns the exception text, and employees
                         ' after this one are not processed.
-                        If NuevoCamarero.dr.GetColumnsInError.Length = 0 Then
+                        If NuevoCamarero.EmployeeRow.GetColumnsInError.Length = 0 Then
                             Return NuevoCamarero.CadenaExcepcion
                         End If
 
                         'Recorremos todos los campos con problema detectado para corregirlos
-                        For Each dc_error In NuevoCamarero.dr.GetColumnsInError
+                        For Each dc_error In NuevoCamarero.EmployeeRow.GetColumnsInError
                             ' Each pass corrects the known columns and the Do loop retries the
                             ' save. Tipo_Empleado and PassWord are the only columns fixed
                             ' automatically.
@@ -314,13 +314,13 @@ Partial Public Class ArticleImporter
                                 Case "Tipo_Empleado"
                                     ' Falls back to the same generic type used when the FATS type
                                     ' cannot be found.
-                                    NuevoCamarero.dr.Tipo_Empleado = 99D
+                                    NuevoCamarero.EmployeeRow.Tipo_Empleado = 99D
                                     Tabla_Lectura("Tipo de Empleado inexistente, se asignará tipo genérico (código 99)", 1)
 
                                 Case "PassWord"
                                     ' A rejected password is replaced with 0000, and the next
                                     ' Grabar attempt uses this value.
-                                    NuevoCamarero.dr.PassWord = "0000"
+                                    NuevoCamarero.EmployeeRow.PassWord = "0000"
                                     Tabla_Lectura("Password de Camarero incorrecto, se asignará 0000 por defecto", 1)
 
                                 Case Else

@@ -642,38 +642,38 @@ ClienteSinPoblacion:
 
                 If ClienteExiste = False Then
                     aG.Nuevo(FRC)
-                    aG.DTCf.Nombre_Fiscal = FRDF(1)
+                    aG.CustomerRow.Nombre_Fiscal = FRDF(1)
                     ' The long fiscal name is cleared on both paths, so an overwrite erases any
                     ' stored value.
-                    aG.DTCf.Nombre_Fiscal_Largo = ""
-                    aG.DTCf.Nombre_Comercial = FRDF(2)
-                    aG.DTCf.Direccion = FRDF(3)
-                    aG.DTCf.Codigo_Postal = FRDF(4)
-                    aG.DTCf.Poblacion = FRDF(5)
-                    aG.DTCf.Provincia = FRDF(6)
-                    aG.DTCf.Tel_Fijo = FRDF(7)
-                    aG.DTCf.Tel_Movil = FRDF(8)
-                    aG.DTCf.TipoDocumento_Cliente = 1D ' Nif
+                    aG.CustomerRow.Nombre_Fiscal_Largo = ""
+                    aG.CustomerRow.Nombre_Comercial = FRDF(2)
+                    aG.CustomerRow.Direccion = FRDF(3)
+                    aG.CustomerRow.Codigo_Postal = FRDF(4)
+                    aG.CustomerRow.Poblacion = FRDF(5)
+                    aG.CustomerRow.Provincia = FRDF(6)
+                    aG.CustomerRow.Tel_Fijo = FRDF(7)
+                    aG.CustomerRow.Tel_Movil = FRDF(8)
+                    aG.CustomerRow.TipoDocumento_Cliente = 1D ' Nif
                     ' The country of residence is set to 0 and the document type to 1 on both
                     ' paths. An overwrite replaces whatever was stored.
-                    aG.DTCf.CodigoPaisResidencia_Cliente = 0
-                    aG.DTCf.Nif = FRDF(9)
-                    aG.DTCf.E_Mail = FRDF(10)
-                    aG.DTCf.Descuento = IncrementoPrecios
+                    aG.CustomerRow.CodigoPaisResidencia_Cliente = 0
+                    aG.CustomerRow.Nif = FRDF(9)
+                    aG.CustomerRow.E_Mail = FRDF(10)
+                    aG.CustomerRow.Descuento = IncrementoPrecios
                     ' The price type is set only for new customers. An overwrite keeps the stored
                     ' price type.
-                    aG.DTCf.Tipo_Precio = 1D
-                    aG.DTCf.Cliente_Modificado = True
-                    aG.DTCf.Forma_Pago = FRDF(12)
-                    aG.DTCf.Representante = FRDF(13)
-                    aG.DTCf.Zona = FRDF(14)
-                    aG.DTCf.Codigo_Iva = FRDF(15)
-                    aG.DTCf.Tarifa_Cliente = FRDF(16)
+                    aG.CustomerRow.Tipo_Precio = 1D
+                    aG.CustomerRow.Cliente_Modificado = True
+                    aG.CustomerRow.Forma_Pago = FRDF(12)
+                    aG.CustomerRow.Representante = FRDF(13)
+                    aG.CustomerRow.Zona = FRDF(14)
+                    aG.CustomerRow.Codigo_Iva = FRDF(15)
+                    aG.CustomerRow.Tarifa_Cliente = FRDF(16)
                     If FRDF.GetUpperBound(0) > 16 Then
-                        aG.DTCf.Tipo_Cliente = CodigoTipoCliente
+                        aG.CustomerRow.Tipo_Cliente = CodigoTipoCliente
                     End If
                     If FRDF.GetUpperBound(0) > 17 Then
-                        aG.DTCf.Imp_Max_Credito = ValorTemp
+                        aG.CustomerRow.Imp_Max_Credito = ValorTemp
                     End If
                     ' Null filling runs only for new records, and always before validation.
                     aG.RellenaNulosCabecera()
@@ -693,31 +693,31 @@ ClienteSinPoblacion:
                     ' Fields not assigned below keep their stored values.
                     aG.Leer(FRC)
 
-                    aG.DTCf.Nombre_Fiscal = FRDF(1)
-                    aG.DTCf.Nombre_Fiscal_Largo = ""
-                    aG.DTCf.Nombre_Comercial = FRDF(2)
-                    aG.DTCf.Direccion = FRDF(3)
-                    aG.DTCf.Codigo_Postal = FRDF(4)
-                    aG.DTCf.Poblacion = FRDF(5)
-                    aG.DTCf.Provincia = FRDF(6)
-                    aG.DTCf.Tel_Fijo = FRDF(7)
-                    aG.DTCf.Tel_Movil = FRDF(8)
-                    aG.DTCf.CodigoPaisResidencia_Cliente = 0
-                    aG.DTCf.TipoDocumento_Cliente = 1D ' Nif
-                    aG.DTCf.Nif = FRDF(9)
-                    aG.DTCf.E_Mail = FRDF(10)
-                    aG.DTCf.Descuento = IncrementoPrecios
-                    aG.DTCf.Cliente_Modificado = True
-                    aG.DTCf.Forma_Pago = FRDF(12)
-                    aG.DTCf.Representante = FRDF(13)
-                    aG.DTCf.Zona = FRDF(14)
-                    aG.DTCf.Codigo_Iva = FRDF(15)
-                    aG.DTCf.Tarifa_Cliente = FRDF(16)
+                    aG.CustomerRow.Nombre_Fiscal = FRDF(1)
+                    aG.CustomerRow.Nombre_Fiscal_Largo = ""
+                    aG.CustomerRow.Nombre_Comercial = FRDF(2)
+                    aG.CustomerRow.Direccion = FRDF(3)
+                    aG.CustomerRow.Codigo_Postal = FRDF(4)
+                    aG.CustomerRow.Poblacion = FRDF(5)
+                    aG.CustomerRow.Provincia = FRDF(6)
+                    aG.CustomerRow.Tel_Fijo = FRDF(7)
+                    aG.CustomerRow.Tel_Movil = FRDF(8)
+                    aG.CustomerRow.CodigoPaisResidencia_Cliente = 0
+                    aG.CustomerRow.TipoDocumento_Cliente = 1D ' Nif
+                    aG.CustomerRow.Nif = FRDF(9)
+                    aG.CustomerRow.E_Mail = FRDF(10)
+                    aG.CustomerRow.Descuento = IncrementoPrecios
+                    aG.CustomerRow.Cliente_Modificado = True
+                    aG.CustomerRow.Forma_Pago = FRDF(12)
+                    aG.CustomerRow.Representante = FRDF(13)
+                    aG.CustomerRow.Zona = FRDF(14)
+                    aG.CustomerRow.Codigo_Iva = FRDF(15)
+                    aG.CustomerRow.Tarifa_Cliente = FRDF(16)
                     If FRDF.GetUpperBound(0) > 16 Then
-                        aG.DTCf.Tipo_Cliente = CodigoTipoCliente
+                        aG.CustomerRow.Tipo_Cliente = CodigoTipoCliente
                     End If
                     If FRDF.GetUpperBound(0) > 17 Then
-                        aG.DTCf.Imp_Max_Credito = ValorTemp
+                        aG.CustomerRow.Imp_Max_Credito = ValorTemp
                     End If
                     RETGR = aG.ListaErroresValidacion
                     ' A record that fails validation is reported and left unsaved. The existing

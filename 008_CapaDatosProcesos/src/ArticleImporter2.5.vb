@@ -552,18 +552,18 @@ Partial Public Class ArticleImporter2
                 If existe = False Or (existe = True And sobreCamareros = True) Then
                     If existe = False Then
                         btCamareros.Nuevo(codcam)
-                        btCamareros.dtCam.Nombre = campos(1)
-                        btCamareros.dtCam.Direccion = campos(2)
-                        btCamareros.dtCam.Codigo_Postal = campos(3)
-                        btCamareros.dtCam.Poblacion = campos(4)
-                        btCamareros.dtCam.Nif = campos(5)
-                        btCamareros.dtCam.Tel_Fijo = campos(6)
-                        btCamareros.dtCam.Tel_Movil = campos(7)
-                        btCamareros.dtCam.E_Mail = campos(8)
+                        btCamareros.EmployeeRow.Nombre = campos(1)
+                        btCamareros.EmployeeRow.Direccion = campos(2)
+                        btCamareros.EmployeeRow.Codigo_Postal = campos(3)
+                        btCamareros.EmployeeRow.Poblacion = campos(4)
+                        btCamareros.EmployeeRow.Nif = campos(5)
+                        btCamareros.EmployeeRow.Tel_Fijo = campos(6)
+                        btCamareros.EmployeeRow.Tel_Movil = campos(7)
+                        btCamareros.EmployeeRow.E_Mail = campos(8)
                         ' These two values are set only for new waiters. Overwriting an existing
                         ' waiter leaves them as Leer loaded them.
-                        btCamareros.dtCam.Tipo_Empleado = 1
-                        btCamareros.dtCam.Impresora_Cajon = 0
+                        btCamareros.EmployeeRow.Tipo_Empleado = 1
+                        btCamareros.EmployeeRow.Impresora_Cajon = 0
 
                         btCamareros.RellenaNulosCabecera()
                         errores = btCamareros.ListaErroresValidacion
@@ -578,14 +578,14 @@ Partial Public Class ArticleImporter2
                         End If
                     Else
                         btCamareros.Leer(codcam)
-                        btCamareros.dtCam.Nombre = campos(1)
-                        btCamareros.dtCam.Direccion = campos(2)
-                        btCamareros.dtCam.Codigo_Postal = campos(3)
-                        btCamareros.dtCam.Poblacion = campos(4)
-                        btCamareros.dtCam.Nif = campos(5)
-                        btCamareros.dtCam.Tel_Fijo = campos(6)
-                        btCamareros.dtCam.Tel_Movil = campos(7)
-                        btCamareros.dtCam.E_Mail = campos(8)
+                        btCamareros.EmployeeRow.Nombre = campos(1)
+                        btCamareros.EmployeeRow.Direccion = campos(2)
+                        btCamareros.EmployeeRow.Codigo_Postal = campos(3)
+                        btCamareros.EmployeeRow.Poblacion = campos(4)
+                        btCamareros.EmployeeRow.Nif = campos(5)
+                        btCamareros.EmployeeRow.Tel_Fijo = campos(6)
+                        btCamareros.EmployeeRow.Tel_Movil = campos(7)
+                        btCamareros.EmployeeRow.E_Mail = campos(8)
                         errores = btCamareros.ListaErroresValidacion
                         If errores.Length > 0 Then
                             If rapport Then

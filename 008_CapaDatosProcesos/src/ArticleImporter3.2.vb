@@ -77,147 +77,147 @@ Partial Public Class ArticleImporter3
 
             kt.Nuevo(d.CampoCodigo(1, 0))
 
-            kt.CurrentRow.Nombre_Fiscal = d.CampoString(2, 0)
-            kt.CurrentRow.Nombre_Fiscal_Largo = ""
-            kt.CurrentRow.Nombre_Comercial = d.CampoString(39, 0)
+            kt.CustomerRow.Nombre_Fiscal = d.CampoString(2, 0)
+            kt.CustomerRow.Nombre_Fiscal_Largo = ""
+            kt.CustomerRow.Nombre_Comercial = d.CampoString(39, 0)
             ' The alias is copied from the same source column as the fiscal name.
-            kt.CurrentRow._Alias = d.CampoString(2, 0)
-            kt.CurrentRow.Direccion = d.CampoString(3, 0)
-            kt.CurrentRow.Codigo_Postal = d.CampoString(5, 0)
-            kt.CurrentRow.Poblacion = d.CampoString(4, 0)
-            kt.CurrentRow.Provincia = d.CampoString(6, 0)
-            kt.CurrentRow.Tel_Fijo = d.CampoString(7, 0)
-            kt.CurrentRow.Tel_Movil = d.CampoString(8, 0)
-            kt.CurrentRow.Nif = d.CampoString(9, 0)
-            kt.CurrentRow.CodigoPaisResidencia_Cliente = 0
-            kt.CurrentRow.TipoDocumento_Cliente = 1
-            kt.CurrentRow.E_Mail = d.CampoString(35, 0)
-            kt.CurrentRow.Observaciones = d.CampoString(11, 0)
-            kt.CurrentRow.Descuento = d.CampoDecimal(10, 0)
-            kt.CurrentRow.Cliente_Habitual = d.CampoLogico(20)
+            kt.CustomerRow._Alias = d.CampoString(2, 0)
+            kt.CustomerRow.Direccion = d.CampoString(3, 0)
+            kt.CustomerRow.Codigo_Postal = d.CampoString(5, 0)
+            kt.CustomerRow.Poblacion = d.CampoString(4, 0)
+            kt.CustomerRow.Provincia = d.CampoString(6, 0)
+            kt.CustomerRow.Tel_Fijo = d.CampoString(7, 0)
+            kt.CustomerRow.Tel_Movil = d.CampoString(8, 0)
+            kt.CustomerRow.Nif = d.CampoString(9, 0)
+            kt.CustomerRow.CodigoPaisResidencia_Cliente = 0
+            kt.CustomerRow.TipoDocumento_Cliente = 1
+            kt.CustomerRow.E_Mail = d.CampoString(35, 0)
+            kt.CustomerRow.Observaciones = d.CampoString(11, 0)
+            kt.CustomerRow.Descuento = d.CampoDecimal(10, 0)
+            kt.CustomerRow.Cliente_Habitual = d.CampoLogico(20)
             ' Column 22 also fills Tpv_QueTarifaAplicar and Tarifa_Cliente further down. A change
             ' to this mapping must be repeated in all three places.
-            kt.CurrentRow.Tipo_Precio = d.CampoDecimal(22, 1)
-            kt.CurrentRow.Forma_Pago = d.CampoDecimal(23, 1)
-            kt.CurrentRow.Recargo_Equiv = d.CampoLogico(24)
-            kt.CurrentRow.Dia_Pago1 = d.CampoDecimal(25, 0)
-            kt.CurrentRow.Dia_Pago2 = d.CampoDecimal(26, 0)
+            kt.CustomerRow.Tipo_Precio = d.CampoDecimal(22, 1)
+            kt.CustomerRow.Forma_Pago = d.CampoDecimal(23, 1)
+            kt.CustomerRow.Recargo_Equiv = d.CampoLogico(24)
+            kt.CustomerRow.Dia_Pago1 = d.CampoDecimal(25, 0)
+            kt.CustomerRow.Dia_Pago2 = d.CampoDecimal(26, 0)
             ' The account is the plain concatenation of columns 33, 32 and 27 in that order, with
             ' no separator. For example, "1234", "5678" and "90" give "1234567890".
-            kt.CurrentRow.Cuenta_Corriente = d.CampoString(33, 0) + d.CampoString(32, 0) + d.CampoString(27, 0)
+            kt.CustomerRow.Cuenta_Corriente = d.CampoString(33, 0) + d.CampoString(32, 0) + d.CampoString(27, 0)
             ' The source flag has the opposite meaning, so it is negated.
-            kt.CurrentRow.Albaranes_No_Valorados = Not d.CampoLogico(34)
+            kt.CustomerRow.Albaranes_No_Valorados = Not d.CampoLogico(34)
             ' Fields with no source column are set explicitly to "", 0, False or
             ' zSQL.FechaMinima. A newly mapped source column should replace its constant
             ' here.
-            kt.CurrentRow.SEPA_BIC = ""
-            kt.CurrentRow.SEPA_Codigo_Mandato = ""
-            kt.CurrentRow.SEPA_Codigo_Pais = ""
-            kt.CurrentRow.SEPA_Comunicar_Ref_Mandato = False
-            kt.CurrentRow.SEPA_Cta_Corriente_Anterior = ""
-            kt.CurrentRow.SEPA_Estado_Recibos = 0
-            kt.CurrentRow.SEPA_Fecha_Mandato = zSQL.FechaMinima
-            kt.CurrentRow.SEPA_IBAM_Anterior = ""
-            kt.CurrentRow.SEPA_Notificar_cambio_Banco = False
-            kt.CurrentRow.SEPA_Notificar_Cambio_Cuenta = False
-            kt.CurrentRow.Aplicar_Tarifa_En_Venta = d.CampoLogico(65)
-            kt.CurrentRow.Credito = d.CampoLogico(83)
-            kt.CurrentRow.Facturar_Desde_Tpv_Que_Hacer = d.CampoDecimal(84, 0)
-            kt.CurrentRow.Terminal_Facturar = d.CampoCodigo(85, 0)
-            kt.CurrentRow.Pedir_Cobro_Facturar_Tpv = d.CampoLogico(86)
-            kt.CurrentRow.Fecha_Alta = zSQL.FechaMinima
-            kt.CurrentRow.Direccion2 = ""
-            kt.CurrentRow.Telefono2 = ""
-            kt.CurrentRow.Fax = ""
-            kt.CurrentRow.Web = ""
-            kt.CurrentRow.Direccion1_Envio = ""
-            kt.CurrentRow.Direccion2_Envio = ""
-            kt.CurrentRow.Codigo_Postal_Envio = ""
-            kt.CurrentRow.Poblacion_Envio = ""
-            kt.CurrentRow.Provincia_Envio = ""
-            kt.CurrentRow.Telefono1_Envio = ""
-            kt.CurrentRow.Telefono2_Envio = ""
-            kt.CurrentRow.Fax_Envio = ""
-            kt.CurrentRow.EMail_Envio = ""
-            kt.CurrentRow.Forma_Envio = ""
-            kt.CurrentRow.Codigo_Agencia_Transporte = 0
-            kt.CurrentRow.Retencion = False
-            kt.CurrentRow.Porcen_Retencion = 0
-            kt.CurrentRow.Num_Copias_Fra = 0
-            kt.CurrentRow.Total_Credito_Disponible = 0
-            kt.CurrentRow.Bloquear_Si_Credito_Superado = False
-            kt.CurrentRow.Inicio_Cta_IBAN = ""
-            kt.CurrentRow.Nombre_Banco = ""
-            kt.CurrentRow.Direccion_Banco = ""
-            kt.CurrentRow.Poblacion_Banco = ""
-            kt.CurrentRow.Telefono_Banco = ""
-            kt.CurrentRow.EMail_Banco = ""
-            kt.CurrentRow.Representante = d.CampoCodigo(29, 0)
-            kt.CurrentRow.Porcen_Comision = 0
-            kt.CurrentRow.Zona = d.CampoCodigo(15, 0)
-            kt.CurrentRow.Bloquear_Ventas = False
-            kt.CurrentRow.Motivo_Bloqueo = ""
-            kt.CurrentRow.Fecha_Inicio_Bloqueo = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Final_Bloqueo = zSQL.FechaMinima
-            kt.CurrentRow.Una_Fra_Por_Albaran = False
-            kt.CurrentRow.Minimo_A_Facturar = 0
-            kt.CurrentRow.Fecha_Inicio_Vacaciones1 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Inicio_Vacaciones2 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Inicio_Vacaciones3 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Inicio_Vacaciones4 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Final_Vacaciones1 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Final_Vacaciones2 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Final_Vacaciones3 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Final_Vacaciones4 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Vto_Vacaciones1 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Vto_Vacaciones2 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Vto_Vacaciones3 = zSQL.FechaMinima
-            kt.CurrentRow.Fecha_Vto_Vacaciones4 = zSQL.FechaMinima
-            kt.CurrentRow.Dias_Vto_Vacaciones1 = 0
-            kt.CurrentRow.Dias_Vto_Vacaciones2 = 0
-            kt.CurrentRow.Dias_Vto_Vacaciones3 = 0
-            kt.CurrentRow.Dias_Vto_Vacaciones4 = 0
-            kt.CurrentRow.En_Vacaciones_No_Pedidos = False
-            kt.CurrentRow.En_Vacaciones_No_Albaranes = False
-            kt.CurrentRow.En_Vacaciones_No_Facturas = False
-            kt.CurrentRow.Responsable_Trazabilidad = ""
-            kt.CurrentRow.Direccion_Trazabilidad = ""
-            kt.CurrentRow.Codigo_Postal_Trazabilidad = ""
-            kt.CurrentRow.Poblacion_Trazabilidad = ""
-            kt.CurrentRow.Telefono1_Trazabilidad = ""
-            kt.CurrentRow.Telefono2_Trazabilidad = ""
-            kt.CurrentRow.EMail_Trazabilidad = ""
-            kt.CurrentRow.Codigo_Iva = d.CampoCodigo(28, 0)
-            kt.CurrentRow.Pais = ""
-            kt.CurrentRow.NoEnviar_Documentacion_Email = False
-            kt.CurrentRow.Enviar_Email_Publicidad = False
-            kt.CurrentRow.Persona_QueEfectua_BloqueoVentas = ""
-            kt.CurrentRow.Porcen_Retencion_Comercial = 0
-            kt.CurrentRow.UnaFra_Por_Delegacion = False
-            kt.CurrentRow.UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion = False
+            kt.CustomerRow.SEPA_BIC = ""
+            kt.CustomerRow.SEPA_Codigo_Mandato = ""
+            kt.CustomerRow.SEPA_Codigo_Pais = ""
+            kt.CustomerRow.SEPA_Comunicar_Ref_Mandato = False
+            kt.CustomerRow.SEPA_Cta_Corriente_Anterior = ""
+            kt.CustomerRow.SEPA_Estado_Recibos = 0
+            kt.CustomerRow.SEPA_Fecha_Mandato = zSQL.FechaMinima
+            kt.CustomerRow.SEPA_IBAM_Anterior = ""
+            kt.CustomerRow.SEPA_Notificar_cambio_Banco = False
+            kt.CustomerRow.SEPA_Notificar_Cambio_Cuenta = False
+            kt.CustomerRow.Aplicar_Tarifa_En_Venta = d.CampoLogico(65)
+            kt.CustomerRow.Credito = d.CampoLogico(83)
+            kt.CustomerRow.Facturar_Desde_Tpv_Que_Hacer = d.CampoDecimal(84, 0)
+            kt.CustomerRow.Terminal_Facturar = d.CampoCodigo(85, 0)
+            kt.CustomerRow.Pedir_Cobro_Facturar_Tpv = d.CampoLogico(86)
+            kt.CustomerRow.Fecha_Alta = zSQL.FechaMinima
+            kt.CustomerRow.Direccion2 = ""
+            kt.CustomerRow.Telefono2 = ""
+            kt.CustomerRow.Fax = ""
+            kt.CustomerRow.Web = ""
+            kt.CustomerRow.Direccion1_Envio = ""
+            kt.CustomerRow.Direccion2_Envio = ""
+            kt.CustomerRow.Codigo_Postal_Envio = ""
+            kt.CustomerRow.Poblacion_Envio = ""
+            kt.CustomerRow.Provincia_Envio = ""
+            kt.CustomerRow.Telefono1_Envio = ""
+            kt.CustomerRow.Telefono2_Envio = ""
+            kt.CustomerRow.Fax_Envio = ""
+            kt.CustomerRow.EMail_Envio = ""
+            kt.CustomerRow.Forma_Envio = ""
+            kt.CustomerRow.Codigo_Agencia_Transporte = 0
+            kt.CustomerRow.Retencion = False
+            kt.CustomerRow.Porcen_Retencion = 0
+            kt.CustomerRow.Num_Copias_Fra = 0
+            kt.CustomerRow.Total_Credito_Disponible = 0
+            kt.CustomerRow.Bloquear_Si_Credito_Superado = False
+            kt.CustomerRow.Inicio_Cta_IBAN = ""
+            kt.CustomerRow.Nombre_Banco = ""
+            kt.CustomerRow.Direccion_Banco = ""
+            kt.CustomerRow.Poblacion_Banco = ""
+            kt.CustomerRow.Telefono_Banco = ""
+            kt.CustomerRow.EMail_Banco = ""
+            kt.CustomerRow.Representante = d.CampoCodigo(29, 0)
+            kt.CustomerRow.Porcen_Comision = 0
+            kt.CustomerRow.Zona = d.CampoCodigo(15, 0)
+            kt.CustomerRow.Bloquear_Ventas = False
+            kt.CustomerRow.Motivo_Bloqueo = ""
+            kt.CustomerRow.Fecha_Inicio_Bloqueo = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Final_Bloqueo = zSQL.FechaMinima
+            kt.CustomerRow.Una_Fra_Por_Albaran = False
+            kt.CustomerRow.Minimo_A_Facturar = 0
+            kt.CustomerRow.Fecha_Inicio_Vacaciones1 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Inicio_Vacaciones2 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Inicio_Vacaciones3 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Inicio_Vacaciones4 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Final_Vacaciones1 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Final_Vacaciones2 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Final_Vacaciones3 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Final_Vacaciones4 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Vto_Vacaciones1 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Vto_Vacaciones2 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Vto_Vacaciones3 = zSQL.FechaMinima
+            kt.CustomerRow.Fecha_Vto_Vacaciones4 = zSQL.FechaMinima
+            kt.CustomerRow.Dias_Vto_Vacaciones1 = 0
+            kt.CustomerRow.Dias_Vto_Vacaciones2 = 0
+            kt.CustomerRow.Dias_Vto_Vacaciones3 = 0
+            kt.CustomerRow.Dias_Vto_Vacaciones4 = 0
+            kt.CustomerRow.En_Vacaciones_No_Pedidos = False
+            kt.CustomerRow.En_Vacaciones_No_Albaranes = False
+            kt.CustomerRow.En_Vacaciones_No_Facturas = False
+            kt.CustomerRow.Responsable_Trazabilidad = ""
+            kt.CustomerRow.Direccion_Trazabilidad = ""
+            kt.CustomerRow.Codigo_Postal_Trazabilidad = ""
+            kt.CustomerRow.Poblacion_Trazabilidad = ""
+            kt.CustomerRow.Telefono1_Trazabilidad = ""
+            kt.CustomerRow.Telefono2_Trazabilidad = ""
+            kt.CustomerRow.EMail_Trazabilidad = ""
+            kt.CustomerRow.Codigo_Iva = d.CampoCodigo(28, 0)
+            kt.CustomerRow.Pais = ""
+            kt.CustomerRow.NoEnviar_Documentacion_Email = False
+            kt.CustomerRow.Enviar_Email_Publicidad = False
+            kt.CustomerRow.Persona_QueEfectua_BloqueoVentas = ""
+            kt.CustomerRow.Porcen_Retencion_Comercial = 0
+            kt.CustomerRow.UnaFra_Por_Delegacion = False
+            kt.CustomerRow.UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion = False
 
             ' ClienteInsertaAuto is set only in the non-TPV branch above, and only that branch
             ' reads it.
             If AppConfiguration.HasTpv() Then
-                kt.CurrentRow.Tipo_Cliente = d.CampoCodigo(53, 0)
+                kt.CustomerRow.Tipo_Cliente = d.CampoCodigo(53, 0)
             Else
-                kt.CurrentRow.Tipo_Cliente = ClienteInsertaAuto
+                kt.CustomerRow.Tipo_Cliente = ClienteInsertaAuto
             End If
 
-            kt.CurrentRow.RiesgoEnEmpresaDeCredito = 0
-            kt.CurrentRow.Tpv_QueTarifaAplicar = d.CampoDecimal(22, 1)
-            kt.CurrentRow.Aplicar_Ofertas_En_TPV = False
+            kt.CustomerRow.RiesgoEnEmpresaDeCredito = 0
+            kt.CustomerRow.Tpv_QueTarifaAplicar = d.CampoDecimal(22, 1)
+            kt.CustomerRow.Aplicar_Ofertas_En_TPV = False
 
-            kt.CurrentRow.Cliente_Modificado = True
-            kt.CurrentRow.Serie_Venta_Tpv = ""
-            kt.CurrentRow.Serie_Venta_Tpv2 = ""
-            kt.CurrentRow.Serie_Venta_Tpv3 = ""
-            kt.CurrentRow.Opcion_Documentos_Tpv = 3
-            kt.CurrentRow.Tipo_Remesa = ClienteRemesaInsertaAuto
-            kt.CurrentRow.Tarifa_Cliente = d.CampoDecimal(22, 1)
+            kt.CustomerRow.Cliente_Modificado = True
+            kt.CustomerRow.Serie_Venta_Tpv = ""
+            kt.CustomerRow.Serie_Venta_Tpv2 = ""
+            kt.CustomerRow.Serie_Venta_Tpv3 = ""
+            kt.CustomerRow.Opcion_Documentos_Tpv = 3
+            kt.CustomerRow.Tipo_Remesa = ClienteRemesaInsertaAuto
+            kt.CustomerRow.Tarifa_Cliente = d.CampoDecimal(22, 1)
             ' Each customer first pays for itself. The second pass replaces this only for rows
             ' whose column 37 names a different customer.
-            kt.CurrentRow.ClienteDePago_EnTicketsPendientes = kt.CurrentRow.Codigo
+            kt.CustomerRow.ClienteDePago_EnTicketsPendientes = kt.CustomerRow.Codigo
 
             ' Any failure while copying the photo is swallowed, so a missing or unreadable photo
             ' never stops the import. Ruta_Foto is set only after the copy returns.
@@ -225,106 +225,106 @@ Partial Public Class ArticleImporter3
                 If d.CampoString(82, 0) <> "" Then
                     ' For customer code 15, the file is FotoCliente-15.jpg in the shared images
                     ' folder, and Ruta_Foto stores "#FotoCliente-15.jpg".
-                    Dim NombreImag As String = zClsAplicacion.Rutas.ImagenesCompartidas & "\" & "FotoCliente-" & kt.CurrentRow.Codigo & ".jpg"
+                    Dim NombreImag As String = zClsAplicacion.Rutas.ImagenesCompartidas & "\" & "FotoCliente-" & kt.CustomerRow.Codigo & ".jpg"
                     ' An earlier photo for the same code is deleted first, so the copy never meets
                     ' an existing target.
                     If My.Computer.FileSystem.FileExists(NombreImag) Then My.Computer.FileSystem.DeleteFile(NombreImag)
                     My.Computer.FileSystem.CopyFile(d.CampoString(82, 0), NombreImag)
-                    kt.CurrentRow.Ruta_Foto = "#FotoCliente-" & kt.CurrentRow.Codigo & ".jpg"
+                    kt.CustomerRow.Ruta_Foto = "#FotoCliente-" & kt.CustomerRow.Codigo & ".jpg"
                 End If
             Catch Exc As Exception
             End Try
 
-            kt.CurrentRow.Fecha_Nacimiento = d.CampoFecha(50)
+            kt.CustomerRow.Fecha_Nacimiento = d.CampoFecha(50)
             ' Any value other than "H", including an empty one, is stored as 2.
             If d.CampoString(51, 0) = "H" Then
-                kt.CurrentRow.Hombre_Mujer = 1
+                kt.CustomerRow.Hombre_Mujer = 1
             Else
-                kt.CurrentRow.Hombre_Mujer = 2
+                kt.CustomerRow.Hombre_Mujer = 2
             End If
 
-            kt.CurrentRow.Recordatorio_Fecha1 = d.CampoFecha(54)
-            kt.CurrentRow.Recordatorio_Fecha2 = d.CampoFecha(56)
-            kt.CurrentRow.Recordatorio_Fecha3 = d.CampoFecha(58)
-            kt.CurrentRow.Recordatorio_Descripcion1 = d.CampoString(55, 0)
-            kt.CurrentRow.Recordatorio_Descripcion2 = d.CampoString(57, 0)
-            kt.CurrentRow.Recordatorio_Descripcion3 = d.CampoString(59, 0)
-            kt.CurrentRow.Recordatorio_Dia1 = 0
-            kt.CurrentRow.Recordatorio_Dia2 = 0
-            kt.CurrentRow.Recordatorio_Dia3 = 0
-            kt.CurrentRow.Recordatorio_DescDia1 = ""
-            kt.CurrentRow.Recordatorio_DescDia2 = ""
-            kt.CurrentRow.Recordatorio_DescDia3 = ""
-            kt.CurrentRow.Recordatorio_DiaMes1 = 0
-            kt.CurrentRow.Recordatorio_DiaMes2 = 0
-            kt.CurrentRow.Recordatorio_DiaMes3 = 0
-            kt.CurrentRow.Recordatorio_DiaMes4 = 0
-            kt.CurrentRow.Recordatorio_DiaMes5 = 0
-            kt.CurrentRow.Recordatorio_DiaMes6 = 0
-            kt.CurrentRow.Recordatorio_DescDiaMes1 = ""
-            kt.CurrentRow.Recordatorio_DescDiaMes2 = ""
-            kt.CurrentRow.Recordatorio_DescDiaMes3 = ""
-            kt.CurrentRow.Ficha_Entrada1 = d.CampoCodigo(60, 0)
-            kt.CurrentRow.Ficha_Entrada2 = d.CampoCodigo(61, 0)
-            kt.CurrentRow.Ficha_Entrada3 = d.CampoCodigo(62, 0)
-            kt.CurrentRow.Ficha_Entrada4 = d.CampoCodigo(63, 0)
-            kt.CurrentRow.Ficha_Entrada5 = d.CampoCodigo(64, 0)
-            kt.CurrentRow.AvisosEnAlbaranes = ""
-            kt.CurrentRow.Cuenta_PGC = ""
-            kt.CurrentRow.Emitir_Fra_Por_Empleado = False
-            kt.CurrentRow.Deshabilitar_Sin_Empleado = False
-            kt.CurrentRow.Imp_Pendiente_Cobrar = 0
-            kt.CurrentRow.Imp_Pendiente_Facturar = 0
-            kt.CurrentRow.Importe_Cobrado_Albaranes = 0
-            kt.CurrentRow.Total_Credito_Pendiente = 0
-            kt.CurrentRow.Imp_Max_Credito = 0
-            kt.CurrentRow.Avisar_Credito_Superado = False
-            kt.CurrentRow.No_Pend_Si_Credito_Superado = False
-            kt.CurrentRow.Puntos_Fusion = 0
-            kt.CurrentRow.Fecha_Fusion = zSQL.FechaMinima
-            kt.CurrentRow.Codigo_Calle_SDO = 0
-            kt.CurrentRow.Numero_SDO = ""
-            kt.CurrentRow.Codigo_Calle_Envio_SDO = 0
-            kt.CurrentRow.Direccion_Envio_SDO = ""
-            kt.CurrentRow.Numero_Envio_SDO = ""
-            kt.CurrentRow.Codigo_Postal_Envio_SDO = ""
-            kt.CurrentRow.Poblacion_Envio_SDO = ""
-            kt.CurrentRow.Tel_Fijo_Envio_SDO = ""
-            kt.CurrentRow.Tel_Movil_Envio_SDO = ""
-            kt.CurrentRow.Nota_Ultimo_Pedido1_SDO = ""
-            kt.CurrentRow.Nota_Ultimo_Pedido2_SDO = ""
-            kt.CurrentRow.Nota_Ultimo_Pedido3_SDO = ""
-            kt.CurrentRow.Nota_Ultimo_Pedido4_SDO = ""
-            kt.CurrentRow.Entrega_Cliente_SDO = 0
-            kt.CurrentRow.Tipo_Ultimo_Consumo_SDO = 0
-            kt.CurrentRow.Numero_Ultimo_Consumo_SDO = 0
-            kt.CurrentRow.Terminal_Ultimo_Consumo_SDO = 0
-            kt.CurrentRow.Serie_Ultimo_Consumo_SDO = ""
-            kt.CurrentRow.Fecha_Ultimo_Consumo_SDO = zSQL.FechaMinima
-            kt.CurrentRow.Importe_Ultimo_Consumo_SDO = 0
-            kt.CurrentRow.Total_Ventas_Mes_SDO = 0
-            kt.CurrentRow.Numero_Ventas_Mes_SDO = 0
-            kt.CurrentRow.Mes_Ventas_SDO = 0
-            kt.CurrentRow.Total_ventas_Anyo_SDO = 0
-            kt.CurrentRow.Numero_Ventas_Anyo_SDO = 0
-            kt.CurrentRow.Anyo_Ventas_SDO = 0
-            kt.CurrentRow.Total_Ventas_SDO = 0
-            kt.CurrentRow.Numero_Ventas_SDO = 0
-            kt.CurrentRow.Fecha_CaducidadTarjeta = zSQL.FechaMinima
-            kt.CurrentRow.BloquearCargaTarjetaPrepago_EnVending = False
-            kt.CurrentRow.SubTarjeta_Activa = 0
-            kt.CurrentRow.Cliente_Inactivo = False
-            kt.CurrentRow.Motivo_Cliente_Inactivo = ""
-            kt.CurrentRow.Numero_Identificacion_Local_TarjetasPrepago = ""
-            kt.CurrentRow.Codigo_Pulsera = ""
-            kt.CurrentRow.CodigoAlternativoCliente = ""
+            kt.CustomerRow.Recordatorio_Fecha1 = d.CampoFecha(54)
+            kt.CustomerRow.Recordatorio_Fecha2 = d.CampoFecha(56)
+            kt.CustomerRow.Recordatorio_Fecha3 = d.CampoFecha(58)
+            kt.CustomerRow.Recordatorio_Descripcion1 = d.CampoString(55, 0)
+            kt.CustomerRow.Recordatorio_Descripcion2 = d.CampoString(57, 0)
+            kt.CustomerRow.Recordatorio_Descripcion3 = d.CampoString(59, 0)
+            kt.CustomerRow.Recordatorio_Dia1 = 0
+            kt.CustomerRow.Recordatorio_Dia2 = 0
+            kt.CustomerRow.Recordatorio_Dia3 = 0
+            kt.CustomerRow.Recordatorio_DescDia1 = ""
+            kt.CustomerRow.Recordatorio_DescDia2 = ""
+            kt.CustomerRow.Recordatorio_DescDia3 = ""
+            kt.CustomerRow.Recordatorio_DiaMes1 = 0
+            kt.CustomerRow.Recordatorio_DiaMes2 = 0
+            kt.CustomerRow.Recordatorio_DiaMes3 = 0
+            kt.CustomerRow.Recordatorio_DiaMes4 = 0
+            kt.CustomerRow.Recordatorio_DiaMes5 = 0
+            kt.CustomerRow.Recordatorio_DiaMes6 = 0
+            kt.CustomerRow.Recordatorio_DescDiaMes1 = ""
+            kt.CustomerRow.Recordatorio_DescDiaMes2 = ""
+            kt.CustomerRow.Recordatorio_DescDiaMes3 = ""
+            kt.CustomerRow.Ficha_Entrada1 = d.CampoCodigo(60, 0)
+            kt.CustomerRow.Ficha_Entrada2 = d.CampoCodigo(61, 0)
+            kt.CustomerRow.Ficha_Entrada3 = d.CampoCodigo(62, 0)
+            kt.CustomerRow.Ficha_Entrada4 = d.CampoCodigo(63, 0)
+            kt.CustomerRow.Ficha_Entrada5 = d.CampoCodigo(64, 0)
+            kt.CustomerRow.AvisosEnAlbaranes = ""
+            kt.CustomerRow.Cuenta_PGC = ""
+            kt.CustomerRow.Emitir_Fra_Por_Empleado = False
+            kt.CustomerRow.Deshabilitar_Sin_Empleado = False
+            kt.CustomerRow.Imp_Pendiente_Cobrar = 0
+            kt.CustomerRow.Imp_Pendiente_Facturar = 0
+            kt.CustomerRow.Importe_Cobrado_Albaranes = 0
+            kt.CustomerRow.Total_Credito_Pendiente = 0
+            kt.CustomerRow.Imp_Max_Credito = 0
+            kt.CustomerRow.Avisar_Credito_Superado = False
+            kt.CustomerRow.No_Pend_Si_Credito_Superado = False
+            kt.CustomerRow.Puntos_Fusion = 0
+            kt.CustomerRow.Fecha_Fusion = zSQL.FechaMinima
+            kt.CustomerRow.Codigo_Calle_SDO = 0
+            kt.CustomerRow.Numero_SDO = ""
+            kt.CustomerRow.Codigo_Calle_Envio_SDO = 0
+            kt.CustomerRow.Direccion_Envio_SDO = ""
+            kt.CustomerRow.Numero_Envio_SDO = ""
+            kt.CustomerRow.Codigo_Postal_Envio_SDO = ""
+            kt.CustomerRow.Poblacion_Envio_SDO = ""
+            kt.CustomerRow.Tel_Fijo_Envio_SDO = ""
+            kt.CustomerRow.Tel_Movil_Envio_SDO = ""
+            kt.CustomerRow.Nota_Ultimo_Pedido1_SDO = ""
+            kt.CustomerRow.Nota_Ultimo_Pedido2_SDO = ""
+            kt.CustomerRow.Nota_Ultimo_Pedido3_SDO = ""
+            kt.CustomerRow.Nota_Ultimo_Pedido4_SDO = ""
+            kt.CustomerRow.Entrega_Cliente_SDO = 0
+            kt.CustomerRow.Tipo_Ultimo_Consumo_SDO = 0
+            kt.CustomerRow.Numero_Ultimo_Consumo_SDO = 0
+            kt.CustomerRow.Terminal_Ultimo_Consumo_SDO = 0
+            kt.CustomerRow.Serie_Ultimo_Consumo_SDO = ""
+            kt.CustomerRow.Fecha_Ultimo_Consumo_SDO = zSQL.FechaMinima
+            kt.CustomerRow.Importe_Ultimo_Consumo_SDO = 0
+            kt.CustomerRow.Total_Ventas_Mes_SDO = 0
+            kt.CustomerRow.Numero_Ventas_Mes_SDO = 0
+            kt.CustomerRow.Mes_Ventas_SDO = 0
+            kt.CustomerRow.Total_ventas_Anyo_SDO = 0
+            kt.CustomerRow.Numero_Ventas_Anyo_SDO = 0
+            kt.CustomerRow.Anyo_Ventas_SDO = 0
+            kt.CustomerRow.Total_Ventas_SDO = 0
+            kt.CustomerRow.Numero_Ventas_SDO = 0
+            kt.CustomerRow.Fecha_CaducidadTarjeta = zSQL.FechaMinima
+            kt.CustomerRow.BloquearCargaTarjetaPrepago_EnVending = False
+            kt.CustomerRow.SubTarjeta_Activa = 0
+            kt.CustomerRow.Cliente_Inactivo = False
+            kt.CustomerRow.Motivo_Cliente_Inactivo = ""
+            kt.CustomerRow.Numero_Identificacion_Local_TarjetasPrepago = ""
+            kt.CustomerRow.Codigo_Pulsera = ""
+            kt.CustomerRow.CodigoAlternativoCliente = ""
 
             ' Each failed save is retried after replacing the rejected reference columns. A
             ' rejected Nif or any unlisted column logs the customer as not generated and leaves
             ' the loop, so that customer is skipped and the import moves to the next source row.
             Do While Not kt.Grabar(False, True, True, True)
                 Dim ColumnasError() As DataColumn
-                ColumnasError = kt.CurrentRow.GetColumnsInError
+                ColumnasError = kt.CustomerRow.GetColumnsInError
                 ' A failure with no column in error cannot be repaired per column, so the whole
                 ' import stops here.
                 If ColumnasError.Length <= 0 Then
@@ -338,27 +338,27 @@ Partial Public Class ArticleImporter3
                         Case "Forma_Pago"
                             ' The original code and the customer are logged before the fallback
                             ' code is saved.
-                            kt.CurrentRow.Forma_Pago = 99
+                            kt.CustomerRow.Forma_Pago = 99
                             WriteLog("F. Pago " & d.CampoDecimal(23, 1) & " inexistente. Se asignará F. Pago 99 al cliente " & d.CampoCodigo(1, 0), 1)
 
                         Case "Terminal_Facturar"
-                            kt.CurrentRow.Terminal_Facturar = 0
+                            kt.CustomerRow.Terminal_Facturar = 0
                             WriteLog("Terminal " & d.CampoCodigo(85, 0) & " inexistente. Se asignará Terminal 0 al cliente " & d.CampoCodigo(1, 0), 1)
 
                         Case "Representante"
-                            kt.CurrentRow.Representante = 99
+                            kt.CustomerRow.Representante = 99
                             WriteLog("Representante " & d.CampoCodigo(29, 0) & " inexistente. Se asignará representante 99 al cliente " & d.CampoCodigo(1, 0), 1)
 
                         Case "Zona"
-                            kt.CurrentRow.Zona = 99
+                            kt.CustomerRow.Zona = 99
                             WriteLog("Zona " & d.CampoCodigo(15, 0) & " inexistente. Se asignará Zona 99 al cliente " & d.CampoCodigo(1, 0), 1)
 
                         Case "Codigo_Iva"
-                            kt.CurrentRow.Codigo_Iva = 99
+                            kt.CustomerRow.Codigo_Iva = 99
                             WriteLog("Iva " & d.CampoCodigo(28, 0) & " inexistente. Se asignará Iva 99 al cliente " & d.CampoCodigo(1, 0), 1)
 
                         Case "Tipo_Cliente"
-                            kt.CurrentRow.Tipo_Cliente = 99
+                            kt.CustomerRow.Tipo_Cliente = 99
                             WriteLog("Tipo Cliente Pel. " & d.CampoCodigo(53, 0) & " inexistente. Se asignará Tipo Cliente 99 al cliente " & d.CampoCodigo(1, 0), 1)
 
                         ' Nif is never replaced; the customer is logged at levels 2 and 1 and not
@@ -371,15 +371,15 @@ Partial Public Class ArticleImporter3
                         ' Entry card codes are reset to 0 without a log line, unlike the other
                         ' replacements.
                         Case "Ficha_Entrada1"
-                            kt.CurrentRow.Ficha_Entrada1 = 0
+                            kt.CustomerRow.Ficha_Entrada1 = 0
                         Case "Ficha_Entrada2"
-                            kt.CurrentRow.Ficha_Entrada2 = 0
+                            kt.CustomerRow.Ficha_Entrada2 = 0
                         Case "Ficha_Entrada3"
-                            kt.CurrentRow.Ficha_Entrada3 = 0
+                            kt.CustomerRow.Ficha_Entrada3 = 0
                         Case "Ficha_Entrada4"
-                            kt.CurrentRow.Ficha_Entrada4 = 0
+                            kt.CustomerRow.Ficha_Entrada4 = 0
                         Case "Ficha_Entrada5"
-                            kt.CurrentRow.Ficha_Entrada5 = 0
+                            kt.CustomerRow.Ficha_Entrada5 = 0
                         Case Else
                             WriteLog("Cliente " & d.CampoCodigo(1, 0) & " no generado." & kt.CadenaExcepcion, 2)
                             WriteLog("Cliente " & d.CampoCodigo(1, 0) & " no generado." & kt.CadenaExcepcion, 1)
@@ -413,10 +413,10 @@ Partial Public Class ArticleImporter3
                 If kt.Leer(d.CampoCodigo(37, 0)) Then
                     Try
                         kt.Leer(d.CampoCodigo(1, 0))
-                        kt.CurrentRow.ClienteDePago_EnTicketsPendientes = d.CampoCodigo(37, 0)
+                        kt.CustomerRow.ClienteDePago_EnTicketsPendientes = d.CampoCodigo(37, 0)
                         kt.Grabar(False, True, True, True)
                     Catch ex As Exception
-                        WriteLog("ERROR al asignar cliente de pago al cliente " & kt.CurrentRow.Codigo & ex.Message, 2)
+                        WriteLog("ERROR al asignar cliente de pago al cliente " & kt.CustomerRow.Codigo & ex.Message, 2)
                     End Try
                 End If
 

@@ -304,100 +304,100 @@ Partial Public Class ArticleImporter3
             Next
 
             Menu.Nuevo(Contador)
-            Menu.Menu.Descripcion = CabeceraMEnu.CampoString(2, 0)
-            Menu.Menu.MenuDegustacion = CabeceraMEnu.CampoLogico(14)
+            Menu.GroupSettings.Descripcion = CabeceraMEnu.CampoString(2, 0)
+            Menu.GroupSettings.MenuDegustacion = CabeceraMEnu.CampoLogico(14)
 
             'AÑADIMOS NODOS A TABLA PADRE 
-            Menu.Menu.MaxPlatosPorPax = CabeceraMEnu.CampoDecimal(3, 0)
+            Menu.GroupSettings.MaxPlatosPorPax = CabeceraMEnu.CampoDecimal(3, 0)
             ' Grupos holds this menu's new dish codes in field order, so empty fields shift later
             ' groups down. For example, if only fields 4 and 6 are filled, field 6's dish becomes
             ' group 2. Unused slots get code 0 and no description but keep their level number.
             If Grupos.Count > 0 AndAlso Platos.Leer(Grupos.Item(0)) Then
-                Menu.Menu.CodGrupo1 = Grupos.Item(0)
-                Menu.Menu.NivelPlato1 = 1
-                Menu.Menu.Descripcion1 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo1 = Grupos.Item(0)
+                Menu.GroupSettings.NivelPlato1 = 1
+                Menu.GroupSettings.Descripcion1 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo1 = 0
-                Menu.Menu.NivelPlato1 = 1
-                Menu.Menu.Descripcion1 = ""
+                Menu.GroupSettings.CodGrupo1 = 0
+                Menu.GroupSettings.NivelPlato1 = 1
+                Menu.GroupSettings.Descripcion1 = ""
             End If
             If Grupos.Count > 1 AndAlso Platos.Leer(Grupos.Item(1)) Then
-                Menu.Menu.CodGrupo2 = Grupos.Item(1)
-                Menu.Menu.NivelPlato2 = 2
-                Menu.Menu.Descripcion2 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo2 = Grupos.Item(1)
+                Menu.GroupSettings.NivelPlato2 = 2
+                Menu.GroupSettings.Descripcion2 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo2 = 0
-                Menu.Menu.NivelPlato2 = 2
-                Menu.Menu.Descripcion2 = ""
+                Menu.GroupSettings.CodGrupo2 = 0
+                Menu.GroupSettings.NivelPlato2 = 2
+                Menu.GroupSettings.Descripcion2 = ""
             End If
             If Grupos.Count > 2 AndAlso Platos.Leer(Grupos.Item(2)) Then
-                Menu.Menu.CodGrupo3 = Grupos.Item(2)
-                Menu.Menu.NivelPlato3 = 3
-                Menu.Menu.Descripcion3 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo3 = Grupos.Item(2)
+                Menu.GroupSettings.NivelPlato3 = 3
+                Menu.GroupSettings.Descripcion3 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo3 = 0
-                Menu.Menu.NivelPlato3 = 3
-                Menu.Menu.Descripcion3 = ""
+                Menu.GroupSettings.CodGrupo3 = 0
+                Menu.GroupSettings.NivelPlato3 = 3
+                Menu.GroupSettings.Descripcion3 = ""
             End If
             If Grupos.Count > 3 AndAlso Platos.Leer(Grupos.Item(3)) Then
-                Menu.Menu.CodGrupo4 = Grupos.Item(3)
-                Menu.Menu.NivelPlato4 = 4
-                Menu.Menu.Descripcion4 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo4 = Grupos.Item(3)
+                Menu.GroupSettings.NivelPlato4 = 4
+                Menu.GroupSettings.Descripcion4 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo4 = 0
-                Menu.Menu.NivelPlato4 = 4
-                Menu.Menu.Descripcion4 = ""
+                Menu.GroupSettings.CodGrupo4 = 0
+                Menu.GroupSettings.NivelPlato4 = 4
+                Menu.GroupSettings.Descripcion4 = ""
             End If
             If Grupos.Count > 4 AndAlso Platos.Leer(Grupos.Item(4)) Then
-                Menu.Menu.CodGrupo5 = Grupos.Item(4)
-                Menu.Menu.NivelPlato5 = 5
-                Menu.Menu.Descripcion5 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo5 = Grupos.Item(4)
+                Menu.GroupSettings.NivelPlato5 = 5
+                Menu.GroupSettings.Descripcion5 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo5 = 0
-                Menu.Menu.NivelPlato5 = 5
-                Menu.Menu.Descripcion5 = ""
+                Menu.GroupSettings.CodGrupo5 = 0
+                Menu.GroupSettings.NivelPlato5 = 5
+                Menu.GroupSettings.Descripcion5 = ""
             End If
             If Grupos.Count > 5 AndAlso Platos.Leer(Grupos.Item(5)) Then
-                Menu.Menu.CodGrupo6 = Grupos.Item(5)
-                Menu.Menu.NivelPlato6 = 6
-                Menu.Menu.Descripcion6 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo6 = Grupos.Item(5)
+                Menu.GroupSettings.NivelPlato6 = 6
+                Menu.GroupSettings.Descripcion6 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo6 = 0
-                Menu.Menu.NivelPlato6 = 6
-                Menu.Menu.Descripcion6 = ""
+                Menu.GroupSettings.CodGrupo6 = 0
+                Menu.GroupSettings.NivelPlato6 = 6
+                Menu.GroupSettings.Descripcion6 = ""
             End If
             If Grupos.Count > 6 AndAlso Platos.Leer(Grupos.Item(6)) Then
-                Menu.Menu.CodGrupo7 = Grupos.Item(6)
-                Menu.Menu.NivelPlato7 = 7
-                Menu.Menu.Descripcion7 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo7 = Grupos.Item(6)
+                Menu.GroupSettings.NivelPlato7 = 7
+                Menu.GroupSettings.Descripcion7 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo7 = 0
-                Menu.Menu.NivelPlato7 = 7
-                Menu.Menu.Descripcion7 = ""
+                Menu.GroupSettings.CodGrupo7 = 0
+                Menu.GroupSettings.NivelPlato7 = 7
+                Menu.GroupSettings.Descripcion7 = ""
             End If
             If Grupos.Count > 7 AndAlso Platos.Leer(Grupos.Item(7)) Then
-                Menu.Menu.CodGrupo8 = Grupos.Item(7)
-                Menu.Menu.NivelPlato8 = 8
-                Menu.Menu.Descripcion8 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo8 = Grupos.Item(7)
+                Menu.GroupSettings.NivelPlato8 = 8
+                Menu.GroupSettings.Descripcion8 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo8 = 0
-                Menu.Menu.NivelPlato8 = 8
-                Menu.Menu.Descripcion8 = ""
+                Menu.GroupSettings.CodGrupo8 = 0
+                Menu.GroupSettings.NivelPlato8 = 8
+                Menu.GroupSettings.Descripcion8 = ""
             End If
             If Grupos.Count > 8 AndAlso Platos.Leer(Grupos.Item(8)) Then
-                Menu.Menu.CodGrupo9 = Grupos.Item(8)
-                Menu.Menu.NivelPlato9 = 9
-                Menu.Menu.Descripcion9 = Platos.Plato.Descripcion
+                Menu.GroupSettings.CodGrupo9 = Grupos.Item(8)
+                Menu.GroupSettings.NivelPlato9 = 9
+                Menu.GroupSettings.Descripcion9 = Platos.Plato.Descripcion
             Else
-                Menu.Menu.CodGrupo9 = 0
-                Menu.Menu.NivelPlato9 = 9
-                Menu.Menu.Descripcion9 = ""
+                Menu.GroupSettings.CodGrupo9 = 0
+                Menu.GroupSettings.NivelPlato9 = 9
+                Menu.GroupSettings.Descripcion9 = ""
             End If
 
             ' Cleared per menu so the next menu's slots start from its own groups.
             Grupos.Clear()
 
-            Menu.Menu.ModoEnvioCocina = 1
+            Menu.GroupSettings.ModoEnvioCocina = 1
 
             ' Lines are matched through the added Codigo column, not through C1.
             For Each lin In MEl.Select("Codigo='" & CabeceraMEnu.CampoString(1, 0) & "'")

@@ -64,9 +64,9 @@ Partial Public Class ArticleImporter3
                 ' The code in source field 1 becomes the terminal code. The same field is written
                 ' into every child row below so that the child rows match the terminal code.
                 terminal.Nuevo(terminalFats.CampoCodigo(1, 0))
-                terminal.akaw.Descripcion = terminalFats.CampoString(2, 0)
-                terminal.akaw.Codigo_Local = terminalFats.CampoCodigo(137, 0)
-                terminal.akaw.Almacen_Salida = terminalFats.CampoCodigo(138, 0)
+                terminal.DatosTerminal.Descripcion = terminalFats.CampoString(2, 0)
+                terminal.DatosTerminal.Codigo_Local = terminalFats.CampoCodigo(137, 0)
+                terminal.DatosTerminal.Almacen_Salida = terminalFats.CampoCodigo(138, 0)
                 ' The series rows are generated only when the terminal has none. The lookups below
                 ' expect rows for movement types 0, 1, 4 and 2 and skip any type that is missing.
                 If terminal.Lin(5).Rows.Count = 0 Then
@@ -74,7 +74,7 @@ Partial Public Class ArticleImporter3
                 End If
                 Dim series As DsTerminales.TerminalesSeriesDataTable = terminal.Lin(5)
                 Dim serie As DsTerminales.TerminalesSeriesRow
-                Dim codigoTerminal = terminal.akaw.Codigo
+                Dim codigoTerminal = terminal.DatosTerminal.Codigo
                 serie = series.FindByTerminalTipoMovimiento(codigoTerminal, 0)
                 If serie IsNot Nothing Then
                     serie.Impresora = terminalFats.CampoCodigo(10, 0)
@@ -95,36 +95,36 @@ Partial Public Class ArticleImporter3
                 If serie IsNot Nothing Then
                     serie.Impresora = terminalFats.CampoCodigo(46, 0)
                 End If
-                terminal.akaw.Impresora_Comprobante_Tic_Aparc = terminalFats.CampoCodigo(83, 0)
-                terminal.akaw.Forma_Pago1 = terminalFats.CampoCodigo(90, 0)
-                terminal.akaw.Forma_Pago2 = terminalFats.CampoCodigo(91, 0)
-                terminal.akaw.Forma_Pago3 = terminalFats.CampoCodigo(92, 0)
-                terminal.akaw.Forma_Pago4 = terminalFats.CampoCodigo(93, 0)
-                terminal.akaw.Forma_Pago5 = terminalFats.CampoCodigo(94, 0)
-                terminal.akaw.Forma_Pago6 = terminalFats.CampoCodigo(95, 0)
-                terminal.akaw.Forma_Pago7 = terminalFats.CampoCodigo(96, 0)
-                terminal.akaw.Forma_Pago8 = terminalFats.CampoCodigo(97, 0)
-                terminal.akaw.Forma_Pago9 = terminalFats.CampoCodigo(98, 0)
-                terminal.akaw.Forma_Pago10 = terminalFats.CampoCodigo(99, 0)
-                terminal.akaw.Impresora_Cajon = terminalFats.CampoCodigo(86, 0)
-                terminal.akaw.Impresora_Informes = terminalFats.CampoCodigo(87, 0)
-                terminal.akaw.Impresora_Display = terminalFats.CampoCodigo(88, 0)
-                terminal.akaw.Descuento = terminalFats.CampoDecimal(123, 0)
-                terminal.akaw.Tipo_Precio_Personal = terminalFats.CampoDecimal(125, 0)
-                terminal.akaw.Camarero_Defecto = terminalFats.CampoCodigo(151, 0)
-                terminal.akaw.Salon_Defecto = terminalFats.CampoCodigo(153, 0)
+                terminal.DatosTerminal.Impresora_Comprobante_Tic_Aparc = terminalFats.CampoCodigo(83, 0)
+                terminal.DatosTerminal.Forma_Pago1 = terminalFats.CampoCodigo(90, 0)
+                terminal.DatosTerminal.Forma_Pago2 = terminalFats.CampoCodigo(91, 0)
+                terminal.DatosTerminal.Forma_Pago3 = terminalFats.CampoCodigo(92, 0)
+                terminal.DatosTerminal.Forma_Pago4 = terminalFats.CampoCodigo(93, 0)
+                terminal.DatosTerminal.Forma_Pago5 = terminalFats.CampoCodigo(94, 0)
+                terminal.DatosTerminal.Forma_Pago6 = terminalFats.CampoCodigo(95, 0)
+                terminal.DatosTerminal.Forma_Pago7 = terminalFats.CampoCodigo(96, 0)
+                terminal.DatosTerminal.Forma_Pago8 = terminalFats.CampoCodigo(97, 0)
+                terminal.DatosTerminal.Forma_Pago9 = terminalFats.CampoCodigo(98, 0)
+                terminal.DatosTerminal.Forma_Pago10 = terminalFats.CampoCodigo(99, 0)
+                terminal.DatosTerminal.Impresora_Cajon = terminalFats.CampoCodigo(86, 0)
+                terminal.DatosTerminal.Impresora_Informes = terminalFats.CampoCodigo(87, 0)
+                terminal.DatosTerminal.Impresora_Display = terminalFats.CampoCodigo(88, 0)
+                terminal.DatosTerminal.Descuento = terminalFats.CampoDecimal(123, 0)
+                terminal.DatosTerminal.Tipo_Precio_Personal = terminalFats.CampoDecimal(125, 0)
+                terminal.DatosTerminal.Camarero_Defecto = terminalFats.CampoCodigo(151, 0)
+                terminal.DatosTerminal.Salon_Defecto = terminalFats.CampoCodigo(153, 0)
                 ' All five usable-room slots are cleared and the terminal is set to work with all
                 ' rooms, so room restrictions are not carried over.
-                terminal.akaw.Salon_Utilizable1 = 0
-                terminal.akaw.Salon_Utilizable2 = 0
-                terminal.akaw.Salon_Utilizable3 = 0
-                terminal.akaw.Salon_Utilizable4 = 0
-                terminal.akaw.Salon_Utilizable5 = 0
-                terminal.akaw.Trabajar_ConTodosLosSalones = True
-                terminal.akaw.MaxiPantalla_Defecto = terminalFats.CampoCodigo(213, 0)
+                terminal.DatosTerminal.Salon_Utilizable1 = 0
+                terminal.DatosTerminal.Salon_Utilizable2 = 0
+                terminal.DatosTerminal.Salon_Utilizable3 = 0
+                terminal.DatosTerminal.Salon_Utilizable4 = 0
+                terminal.DatosTerminal.Salon_Utilizable5 = 0
+                terminal.DatosTerminal.Trabajar_ConTodosLosSalones = True
+                terminal.DatosTerminal.MaxiPantalla_Defecto = terminalFats.CampoCodigo(213, 0)
                 ' The series codes use the unpadded code. Terminal 7 gets series 7TB and 7TM,
                 ' described as "T7 Facturas Simplificadas" and "T7 Facturas Simplificadas Mesa".
-                Dim codigoTexto As String = terminal.akaw.Codigo.ToString("0")
+                Dim codigoTexto As String = terminal.DatosTerminal.Codigo.ToString("0")
                 Dim serieBarra As FiscalRegistry = New FiscalRegistry(True)
                 serieBarra.Nuevo(codigoTexto & "TB")
                 serieBarra.vrc.Descripcion = "T" & codigoTexto & " Facturas Simplificadas"
@@ -218,71 +218,71 @@ Partial Public Class ArticleImporter3
                         serie.Serie = serieMesa.vrc.Serie
                     End If
                 End If
-                terminal.akaw.Desactivar_Combinado_Auto = terminalFats.CampoLogico(12)
-                terminal.akaw.NoDesactivar_Combinado_AL_Cerrar_Ticket = terminalFats.CampoLogico(210)
-                terminal.akaw.Visualizar_Camarero_Comanda = terminalFats.CampoLogico(30)
-                terminal.akaw.Visualizar_Nivel_Comandas = terminalFats.CampoLogico(32)
-                terminal.akaw.CamarerosTerminal_CamarerosGeneral = terminalFats.CampoDecimal(65, 0)
-                terminal.akaw.TipoOrdenacion_Empleados = 1
+                terminal.DatosTerminal.Desactivar_Combinado_Auto = terminalFats.CampoLogico(12)
+                terminal.DatosTerminal.NoDesactivar_Combinado_AL_Cerrar_Ticket = terminalFats.CampoLogico(210)
+                terminal.DatosTerminal.Visualizar_Camarero_Comanda = terminalFats.CampoLogico(30)
+                terminal.DatosTerminal.Visualizar_Nivel_Comandas = terminalFats.CampoLogico(32)
+                terminal.DatosTerminal.CamarerosTerminal_CamarerosGeneral = terminalFats.CampoDecimal(65, 0)
+                terminal.DatosTerminal.TipoOrdenacion_Empleados = 1
                 ' When field 121 is set, the access system is 1. Otherwise the source value is
                 ' shifted up by one, so 0 becomes 2 and 1 becomes 3.
                 If terminalFats.CampoLogico(121) Then
-                    terminal.akaw.Sistema_Acsesos = 1
+                    terminal.DatosTerminal.Sistema_Acsesos = 1
                 Else
-                    terminal.akaw.Sistema_Acsesos = terminalFats.CampoDecimal(145, 0) + 1
+                    terminal.DatosTerminal.Sistema_Acsesos = terminalFats.CampoDecimal(145, 0) + 1
                 End If
                 If terminalFats.CampoLogico(116) Then
-                    terminal.akaw.Pago_Directo = 2
+                    terminal.DatosTerminal.Pago_Directo = 2
                 Else
-                    terminal.akaw.Pago_Directo = 1
+                    terminal.DatosTerminal.Pago_Directo = 1
                 End If
                 ' The code is zero-padded to three digits here, so terminal 7 matches "007".
                 ' Entries in c must use that format. A match sets Perfil_Plus to the terminal's
                 ' own code, and no match leaves it at 0.
-                If c.Contains(terminal.akaw.Codigo.ToString("000")) Then
-                    terminal.akaw.Perfil_Plus = terminal.akaw.Codigo
+                If c.Contains(terminal.DatosTerminal.Codigo.ToString("000")) Then
+                    terminal.DatosTerminal.Perfil_Plus = terminal.DatosTerminal.Codigo
                 Else
-                    terminal.akaw.Perfil_Plus = 0
+                    terminal.DatosTerminal.Perfil_Plus = 0
                 End If
-                terminal.akaw.Imp_Aviso_Caja1 = terminalFats.CampoDecimal(214, 0)
-                terminal.akaw.Imp_Aviso_Caja2 = terminalFats.CampoDecimal(215, 0)
-                terminal.akaw.Imp_Aviso_Caja3 = terminalFats.CampoDecimal(216, 0)
-                terminal.akaw.Pedir_Comensales = terminalFats.CampoLogico(120)
-                terminal.akaw.Obligatorio_EntrarComensales = False
+                terminal.DatosTerminal.Imp_Aviso_Caja1 = terminalFats.CampoDecimal(214, 0)
+                terminal.DatosTerminal.Imp_Aviso_Caja2 = terminalFats.CampoDecimal(215, 0)
+                terminal.DatosTerminal.Imp_Aviso_Caja3 = terminalFats.CampoDecimal(216, 0)
+                terminal.DatosTerminal.Pedir_Comensales = terminalFats.CampoLogico(120)
+                terminal.DatosTerminal.Obligatorio_EntrarComensales = False
                 ' A source value of 2 maps to 1. Every other value, including 1, 0 and
                 ' out-of-range values, maps to 2.
                 Select Case terminalFats.CampoDecimal(165, 0)
                     Case 1
-                        terminal.akaw.Cantidad_Sola = 2
+                        terminal.DatosTerminal.Cantidad_Sola = 2
                     Case 2
-                        terminal.akaw.Cantidad_Sola = 1
+                        terminal.DatosTerminal.Cantidad_Sola = 1
                     Case Else
-                        terminal.akaw.Cantidad_Sola = 2
+                        terminal.DatosTerminal.Cantidad_Sola = 2
                 End Select
-                terminal.akaw.Imprimir_Comprobante_Aparcar = terminalFats.CampoLogico(148)
+                terminal.DatosTerminal.Imprimir_Comprobante_Aparcar = terminalFats.CampoLogico(148)
                 ' These values come from the general parameters, so every imported terminal gets
                 ' the same settings.
-                terminal.akaw.Aparca_Tic_Empleado = parametrosFats.CampoLogico(49)
-                terminal.akaw.Coment_Tic_Aparcados = parametrosFats.CampoLogico(68)
-                terminal.akaw.Activar_Menus_Auto = parametrosFats.CampoLogico(35)
-                terminal.akaw.Activar_FastFood_Auto = parametrosFats.CampoLogico(52)
-                terminal.akaw.Enviar_Recaudacion_Cierre_Dia = 0
-                terminal.akaw.Enviar_Recaudacion_PorEmail_AlCierre = 0
-                terminal.akaw.Exportar_Datos_Cierre_Dia = False
-                terminal.akaw.Comentario_Repeticiones_TicFac = parametrosFats.CampoString(55, 0)
-                terminal.akaw.Numero_Max_Repeticiones_TicFac = parametrosFats.CampoDecimal(24, 0)
-                terminal.akaw.Numero_Max_Repeticiones_Justificantes = 3
-                terminal.akaw.Texto_Emision_Comprobante = parametrosFats.CampoString(56, 0)
-                terminal.akaw.Texto_Display_Linea_Inicial1 = terminalFats.CampoString(25, 0)
-                terminal.akaw.Texto_Display_Linea_Inicial2 = terminalFats.CampoString(28, 0)
-                terminal.akaw.Texto_Display_Cortesia_Linea1 = terminalFats.CampoString(31, 0)
-                terminal.akaw.Texto_Display_Cortesia_Linea2 = terminalFats.CampoString(34, 0)
-                terminal.akaw.Texto_Display_Linea_Final1 = terminalFats.CampoString(37, 0)
-                terminal.akaw.Texto_Display_Linea_Final2 = terminalFats.CampoString(40, 0)
-                terminal.akaw.Tiempo_Display_Mensaje_Cortesia = terminalFats.CampoSegundos(50)
-                terminal.akaw.Activar_Fondo_Espera = terminalFats.CampoLogico(24)
-                terminal.akaw.Fondo_Espera_Salon_Imagen = terminalFats.CampoDecimal(21, 0)
-                terminal.akaw.Fondo_Espera_Tiempo_Activacion = terminalFats.CampoMMSS(22)
+                terminal.DatosTerminal.Aparca_Tic_Empleado = parametrosFats.CampoLogico(49)
+                terminal.DatosTerminal.Coment_Tic_Aparcados = parametrosFats.CampoLogico(68)
+                terminal.DatosTerminal.Activar_Menus_Auto = parametrosFats.CampoLogico(35)
+                terminal.DatosTerminal.Activar_FastFood_Auto = parametrosFats.CampoLogico(52)
+                terminal.DatosTerminal.Enviar_Recaudacion_Cierre_Dia = 0
+                terminal.DatosTerminal.Enviar_Recaudacion_PorEmail_AlCierre = 0
+                terminal.DatosTerminal.Exportar_Datos_Cierre_Dia = False
+                terminal.DatosTerminal.Comentario_Repeticiones_TicFac = parametrosFats.CampoString(55, 0)
+                terminal.DatosTerminal.Numero_Max_Repeticiones_TicFac = parametrosFats.CampoDecimal(24, 0)
+                terminal.DatosTerminal.Numero_Max_Repeticiones_Justificantes = 3
+                terminal.DatosTerminal.Texto_Emision_Comprobante = parametrosFats.CampoString(56, 0)
+                terminal.DatosTerminal.Texto_Display_Linea_Inicial1 = terminalFats.CampoString(25, 0)
+                terminal.DatosTerminal.Texto_Display_Linea_Inicial2 = terminalFats.CampoString(28, 0)
+                terminal.DatosTerminal.Texto_Display_Cortesia_Linea1 = terminalFats.CampoString(31, 0)
+                terminal.DatosTerminal.Texto_Display_Cortesia_Linea2 = terminalFats.CampoString(34, 0)
+                terminal.DatosTerminal.Texto_Display_Linea_Final1 = terminalFats.CampoString(37, 0)
+                terminal.DatosTerminal.Texto_Display_Linea_Final2 = terminalFats.CampoString(40, 0)
+                terminal.DatosTerminal.Tiempo_Display_Mensaje_Cortesia = terminalFats.CampoSegundos(50)
+                terminal.DatosTerminal.Activar_Fondo_Espera = terminalFats.CampoLogico(24)
+                terminal.DatosTerminal.Fondo_Espera_Salon_Imagen = terminalFats.CampoDecimal(21, 0)
+                terminal.DatosTerminal.Fondo_Espera_Tiempo_Activacion = terminalFats.CampoMMSS(22)
                 ' Only the name returned by GetName is kept, prefixed with "@\". For example,
                 ' fondo.jpg is stored as @\fondo.jpg. An empty name stays empty, and any exception
                 ' leaves the path empty instead of stopping the terminal import.
@@ -294,49 +294,49 @@ Partial Public Class ArticleImporter3
                 Catch ex As Exception
                     rutaImagen = ""
                 End Try
-                terminal.akaw.Fondo_Espera_Ruta_Imagen = rutaImagen
-                terminal.akaw.Tiempo_Bloqueo_Automatico = terminalFats.CampoMMSS(52)
-                terminal.akaw.Password_Bloqueo = terminalFats.CampoString(53, 0)
-                terminal.akaw.Activar_Segunda_Pantalla = terminalFats.CampoLogico(44)
-                terminal.akaw.Codigo_Segunda_Pantalla = 0
-                terminal.akaw.Imprimir_Ticket = terminalFats.CampoLogico(113)
-                terminal.akaw.Impresora_Auxiliar = terminalFats.CampoLogico(114)
-                terminal.akaw.Impresion_Cocina_En_Todas_Las_Impresoras = terminalFats.CampoLogico(140)
-                terminal.akaw.Destacar_Articulos_En_Cocina = terminalFats.CampoLogico(141)
-                terminal.akaw.ConCliente_PermitirFacSim = True
-                terminal.akaw.ConCliente_PermitirAlbaran = False
-                terminal.akaw.ConCliente_PermitirFacAlbaran = False
-                terminal.akaw.Recuperar_Empleado_Ultima_Linea = terminalFats.CampoLogico(27)
-                terminal.akaw.Control_Empleados = terminalFats.CampoLogico(45)
-                terminal.akaw.Entrada_Deposito = terminalFats.CampoLogico(11)
-                terminal.akaw.Empleado_Grafico = terminalFats.CampoLogico(47)
-                terminal.akaw.No_Cerrar_Turno_Si_Mesa_Con_Saldo = terminalFats.CampoLogico(146)
-                terminal.akaw.Informes_Nombre_Empresa = terminalFats.CampoString(222, 0)
-                terminal.akaw.Informes_Direccion = terminalFats.CampoString(223, 0)
-                terminal.akaw.Informes_Poblacion = terminalFats.CampoString(224, 0)
-                terminal.akaw.Informes_Nif = terminalFats.CampoString(225, 0)
-                terminal.akaw.Actualizar_Almacen_En_Cierre = parametrosFats.CampoLogico(36)
-                terminal.akaw.Apagar_Ordenador = parametrosFats.CampoDecimal(75, 0)
-                terminal.akaw.Enviar_Datos_Por_Red_AlCierre = parametrosFats.CampoLogico(126)
-                terminal.akaw.Enviar_Datos_Comunicaciones_Cierre = False
-                terminal.akaw.Informes_Codigo_Desc = terminalFats.CampoDecimal(119, 0)
-                terminal.akaw.Hora_Informes = terminalFats.CampoLogico(26)
-                terminal.akaw.Numeracion_Informes = terminalFats.CampoDecimal(217, 0)
-                terminal.akaw.Tipo_Precio_Entradas = terminalFats.CampoDecimal(14, 0)
+                terminal.DatosTerminal.Fondo_Espera_Ruta_Imagen = rutaImagen
+                terminal.DatosTerminal.Tiempo_Bloqueo_Automatico = terminalFats.CampoMMSS(52)
+                terminal.DatosTerminal.Password_Bloqueo = terminalFats.CampoString(53, 0)
+                terminal.DatosTerminal.Activar_Segunda_Pantalla = terminalFats.CampoLogico(44)
+                terminal.DatosTerminal.Codigo_Segunda_Pantalla = 0
+                terminal.DatosTerminal.Imprimir_Ticket = terminalFats.CampoLogico(113)
+                terminal.DatosTerminal.Impresora_Auxiliar = terminalFats.CampoLogico(114)
+                terminal.DatosTerminal.Impresion_Cocina_En_Todas_Las_Impresoras = terminalFats.CampoLogico(140)
+                terminal.DatosTerminal.Destacar_Articulos_En_Cocina = terminalFats.CampoLogico(141)
+                terminal.DatosTerminal.ConCliente_PermitirFacSim = True
+                terminal.DatosTerminal.ConCliente_PermitirAlbaran = False
+                terminal.DatosTerminal.ConCliente_PermitirFacAlbaran = False
+                terminal.DatosTerminal.Recuperar_Empleado_Ultima_Linea = terminalFats.CampoLogico(27)
+                terminal.DatosTerminal.Control_Empleados = terminalFats.CampoLogico(45)
+                terminal.DatosTerminal.Entrada_Deposito = terminalFats.CampoLogico(11)
+                terminal.DatosTerminal.Empleado_Grafico = terminalFats.CampoLogico(47)
+                terminal.DatosTerminal.No_Cerrar_Turno_Si_Mesa_Con_Saldo = terminalFats.CampoLogico(146)
+                terminal.DatosTerminal.Informes_Nombre_Empresa = terminalFats.CampoString(222, 0)
+                terminal.DatosTerminal.Informes_Direccion = terminalFats.CampoString(223, 0)
+                terminal.DatosTerminal.Informes_Poblacion = terminalFats.CampoString(224, 0)
+                terminal.DatosTerminal.Informes_Nif = terminalFats.CampoString(225, 0)
+                terminal.DatosTerminal.Actualizar_Almacen_En_Cierre = parametrosFats.CampoLogico(36)
+                terminal.DatosTerminal.Apagar_Ordenador = parametrosFats.CampoDecimal(75, 0)
+                terminal.DatosTerminal.Enviar_Datos_Por_Red_AlCierre = parametrosFats.CampoLogico(126)
+                terminal.DatosTerminal.Enviar_Datos_Comunicaciones_Cierre = False
+                terminal.DatosTerminal.Informes_Codigo_Desc = terminalFats.CampoDecimal(119, 0)
+                terminal.DatosTerminal.Hora_Informes = terminalFats.CampoLogico(26)
+                terminal.DatosTerminal.Numeracion_Informes = terminalFats.CampoDecimal(217, 0)
+                terminal.DatosTerminal.Tipo_Precio_Entradas = terminalFats.CampoDecimal(14, 0)
                 ' Source values 2 and 3 both map to 3. Every other value, including 1, maps to 1.
                 Select Case terminalFats.CampoDecimal(149, 0)
                     Case 1
-                        terminal.akaw.Tipo_Agrupacion = 1
+                        terminal.DatosTerminal.Tipo_Agrupacion = 1
                     Case 2
-                        terminal.akaw.Tipo_Agrupacion = 3
+                        terminal.DatosTerminal.Tipo_Agrupacion = 3
                     Case 3
-                        terminal.akaw.Tipo_Agrupacion = 3
+                        terminal.DatosTerminal.Tipo_Agrupacion = 3
                     Case Else
-                        terminal.akaw.Tipo_Agrupacion = 1
+                        terminal.DatosTerminal.Tipo_Agrupacion = 1
                 End Select
-                terminal.akaw.Tipo_Precio_SDO = terminalFats.CampoDecimal(63, 1)
-                terminal.akaw.Forma_Pago_Directo_Tarjeta = terminalFats.CampoCodigo(82, 0)
-                terminal.akaw.TipoOrdenacion_ImpAux = 0
+                terminal.DatosTerminal.Tipo_Precio_SDO = terminalFats.CampoDecimal(63, 1)
+                terminal.DatosTerminal.Forma_Pago_Directo_Tarjeta = terminalFats.CampoCodigo(82, 0)
+                terminal.DatosTerminal.TipoOrdenacion_ImpAux = 0
                 Dim contadorTurnos As Integer = 0
                 _progressCallback?.Invoke("Importando precios de barra para el Terminal " & CStr(terminalFats.CampoCodigo(1, 0)) & "...")
                 Dim filasTurnos() As DataRow = turnos.Select()
@@ -363,122 +363,122 @@ Partial Public Class ArticleImporter3
                         terminal.Lin(1).Rows.Add(tipoPrecio)
                     End If
                 Next
-                terminal.akaw.Codigo_Comunicaciones = 0
-                terminal.akaw.Codigo_TerminalComunicaciones = 0
-                terminal.akaw.Direccion_Mail_Propio = ""
-                terminal.akaw.Mejor_Precio_Cliente = False
-                terminal.akaw.No_Permitir_Cambio_Empleado_Por_Operacion = False
-                terminal.akaw.No_Cerrar_Turno_Si_Tickets_Aparcados = False
-                terminal.akaw.Activar_HoraFeliz = False
-                terminal.akaw.Activar_Diseno_Barra = False
-                terminal.akaw.Diseno_Barra = ""
-                terminal.akaw.Utilizar_Conf_ImpAux_DeBarra_Para_SalonesHandy = False
-                terminal.akaw.Utilizar_Conf_ImpAux_DeSalones_Para_Handys = True
-                terminal.akaw.AlRecuperar_TicAparcado = 1
-                terminal.akaw.Referencia_TicAparcado = 0
-                terminal.akaw.Codigo_Plantilla_Red = 0
-                terminal.akaw.Codigo_Plantilla_Com = 0
-                terminal.akaw.No_Enviar_Roturas_Generar_Fichero = False
-                terminal.akaw.Con_Suplementos = False
-                terminal.akaw.Con_Dto_Linea = True
-                terminal.akaw.Peticion_Cambio = 0
-                terminal.akaw.Depar_Defecto_Suplementos = 0
-                terminal.akaw.Tipo_Precio_Regalo = 0
-                terminal.akaw.OmitirPrecio_ActivarDosxUno = False
-                terminal.akaw.Peticion_Cambio_Mesas = 0
-                terminal.akaw.Pedir_Motivo_Abonos = False
-                terminal.akaw.Pedir_Motivo_Anulaciones = False
-                terminal.akaw.Pedir_Motivo_Invitaciones = False
-                terminal.akaw.Empleados_Solo_Con_Dispositivo = False
-                terminal.akaw.Numeracion_Vales = 0
-                terminal.akaw.Diseno_Vales = ""
-                terminal.akaw.Serie_Albaranes = ""
-                terminal.akaw.Ticket_Regalo_Tda = False
-                terminal.akaw.ServidorSQLCAT = ""
-                terminal.akaw.ServidorSQLTAC = ""
-                terminal.akaw.UsuarioCAT = ""
-                terminal.akaw.UsuarioTAC = ""
-                terminal.akaw.PasswordTAC = ""
-                terminal.akaw.PasswordCAT = ""
-                terminal.akaw.OpcionesAvanTAC = False
-                terminal.akaw.OpcionesAvanCAT = False
-                terminal.akaw.InstanciaSQLCAT = ""
-                terminal.akaw.InstanciaSQLTAC = ""
-                terminal.akaw.VisualizacionDisplayPeso = False
-                terminal.akaw.Modo_Balanza = 0
-                terminal.akaw.Mantener_PrecioManual_Barra = True
-                terminal.akaw.Mantener_PrecioManual_Salon = False
-                terminal.akaw.Disenyo_Entradas = "ENTDRV080.DIS"
-                terminal.akaw.Disenyo_Consumicion = "ENTDRV080.DIS"
-                terminal.akaw.Entradas_Para_Todos_Terminales = False
+                terminal.DatosTerminal.Codigo_Comunicaciones = 0
+                terminal.DatosTerminal.Codigo_TerminalComunicaciones = 0
+                terminal.DatosTerminal.Direccion_Mail_Propio = ""
+                terminal.DatosTerminal.Mejor_Precio_Cliente = False
+                terminal.DatosTerminal.No_Permitir_Cambio_Empleado_Por_Operacion = False
+                terminal.DatosTerminal.No_Cerrar_Turno_Si_Tickets_Aparcados = False
+                terminal.DatosTerminal.Activar_HoraFeliz = False
+                terminal.DatosTerminal.Activar_Diseno_Barra = False
+                terminal.DatosTerminal.Diseno_Barra = ""
+                terminal.DatosTerminal.Utilizar_Conf_ImpAux_DeBarra_Para_SalonesHandy = False
+                terminal.DatosTerminal.Utilizar_Conf_ImpAux_DeSalones_Para_Handys = True
+                terminal.DatosTerminal.AlRecuperar_TicAparcado = 1
+                terminal.DatosTerminal.Referencia_TicAparcado = 0
+                terminal.DatosTerminal.Codigo_Plantilla_Red = 0
+                terminal.DatosTerminal.Codigo_Plantilla_Com = 0
+                terminal.DatosTerminal.No_Enviar_Roturas_Generar_Fichero = False
+                terminal.DatosTerminal.Con_Suplementos = False
+                terminal.DatosTerminal.Con_Dto_Linea = True
+                terminal.DatosTerminal.Peticion_Cambio = 0
+                terminal.DatosTerminal.Depar_Defecto_Suplementos = 0
+                terminal.DatosTerminal.Tipo_Precio_Regalo = 0
+                terminal.DatosTerminal.OmitirPrecio_ActivarDosxUno = False
+                terminal.DatosTerminal.Peticion_Cambio_Mesas = 0
+                terminal.DatosTerminal.Pedir_Motivo_Abonos = False
+                terminal.DatosTerminal.Pedir_Motivo_Anulaciones = False
+                terminal.DatosTerminal.Pedir_Motivo_Invitaciones = False
+                terminal.DatosTerminal.Empleados_Solo_Con_Dispositivo = False
+                terminal.DatosTerminal.Numeracion_Vales = 0
+                terminal.DatosTerminal.Diseno_Vales = ""
+                terminal.DatosTerminal.Serie_Albaranes = ""
+                terminal.DatosTerminal.Ticket_Regalo_Tda = False
+                terminal.DatosTerminal.ServidorSQLCAT = ""
+                terminal.DatosTerminal.ServidorSQLTAC = ""
+                terminal.DatosTerminal.UsuarioCAT = ""
+                terminal.DatosTerminal.UsuarioTAC = ""
+                terminal.DatosTerminal.PasswordTAC = ""
+                terminal.DatosTerminal.PasswordCAT = ""
+                terminal.DatosTerminal.OpcionesAvanTAC = False
+                terminal.DatosTerminal.OpcionesAvanCAT = False
+                terminal.DatosTerminal.InstanciaSQLCAT = ""
+                terminal.DatosTerminal.InstanciaSQLTAC = ""
+                terminal.DatosTerminal.VisualizacionDisplayPeso = False
+                terminal.DatosTerminal.Modo_Balanza = 0
+                terminal.DatosTerminal.Mantener_PrecioManual_Barra = True
+                terminal.DatosTerminal.Mantener_PrecioManual_Salon = False
+                terminal.DatosTerminal.Disenyo_Entradas = "ENTDRV080.DIS"
+                terminal.DatosTerminal.Disenyo_Consumicion = "ENTDRV080.DIS"
+                terminal.DatosTerminal.Entradas_Para_Todos_Terminales = False
                 ' Every weekday start and end time is set to today's date at midnight, so the
                 ' start and end of each day are equal.
-                terminal.akaw.Lunes_HoraInicial = DateTime.Today
-                terminal.akaw.Lunes_horaFinal = DateTime.Today
-                terminal.akaw.Martes_HoraInicial = DateTime.Today
-                terminal.akaw.Martes_HoraFinal = DateTime.Today
-                terminal.akaw.Miercoles_HoraInicial = DateTime.Today
-                terminal.akaw.Miercoles_HoraFinal = DateTime.Today
-                terminal.akaw.Jueves_HoraInicial = DateTime.Today
-                terminal.akaw.Jueves_HoraFinal = DateTime.Today
-                terminal.akaw.Viernes_HoraInicial = DateTime.Today
-                terminal.akaw.Viernes_HoraFinal = DateTime.Today
-                terminal.akaw.Sabado_HoraInicial = DateTime.Today
-                terminal.akaw.Sabado_HoraFinal = DateTime.Today
-                terminal.akaw.Domingo_HoraInicial = DateTime.Today
-                terminal.akaw.Domingo_HoraFinal = DateTime.Today
-                terminal.akaw.Texto_Consumicion = ""
-                terminal.akaw.Diseno_Guardarropa = "GRPMAT080.DIS"
-                terminal.akaw.Tipo_Impresion_Informes = 1
-                terminal.akaw.Opcion_PuestaACero_Perchas = 1
-                terminal.akaw.Opcion_PuestaACero_Consumiciones = 1
-                terminal.akaw.Enviar_Recaudacion_PorEmail_AlCierre = 0
-                terminal.akaw.Codigo_Config_Email = 0
-                terminal.akaw.Email_Destinatario = ""
-                terminal.akaw.Repartidor_PorDefecto = 0
-                terminal.akaw.Diseno_Bonos = "BONDRV080.DIS"
-                terminal.akaw.Peticion_FPEnTicketsSDO = False
-                terminal.akaw.Diseno_ChequeRegalo = "CHRDRV080.DIS"
-                terminal.akaw.DevoluIVA = False
-                terminal.akaw.Impresora_Pedidos_Almacen = 0
-                terminal.akaw.Forzar_Cliente_Empleado = False
-                terminal.akaw.AvisarSiClienteConTicketsPendientes = False
-                terminal.akaw.Impresora_DocumentosGestion = 0
-                terminal.akaw.BorrarDisplayDespuesDeTicket = False
-                terminal.akaw.Opcion_AnularApuntesCaja = 1
-                terminal.akaw.Vending_TipoCierre = 0
-                terminal.akaw.Vending_HoraCierreAutomatico = zSQL.FechaMinima()
-                terminal.akaw.Diseno_Encargos = "ENCMAT040.DIS"
-                terminal.akaw.Esperar_Avisos_Jalsavelnda = False
-                terminal.akaw.Diseno_Avisos_Cocina = ""
-                terminal.akaw.Enviar_Datos_Comunicaciones_Cierre_Turno = False
-                terminal.akaw.Enviar_Datos_Red_Cierre_Turno = False
-                terminal.akaw.Multiseleccion_Lineas = True
-                terminal.akaw.ImpAux_Imprimir_Aviso_Traspaso = False
-                terminal.akaw.ImpAux_Diseno_Aviso_Traspaso = ""
-                terminal.akaw.ImpAux_Imprimir_BaseFF = False
-                terminal.akaw.Perfil_ColoresTPV = 0
-                terminal.akaw.VisualizarOpcion_EnviosEmail = False
-                terminal.akaw.Pedir_Motivo_AnulacionesComprobante = False
-                terminal.akaw.Pedir_Motivo_AnulacionesCocina = False
-                terminal.akaw.Pedir_Cod_Informativo = False
-                terminal.akaw.Asignar_CPCli_A_CodInformativo = False
-                terminal.akaw.NumDias_AbrirCaja = 0
-                terminal.akaw.BloquearAperturaSiDiasSuperiores = False
-                terminal.akaw.MonitorDeEntrega_Activo = False
-                terminal.akaw.Direccion_MonitorDeEntrega = ""
-                terminal.akaw.ImpAux_TipoRecepcionAvisosMonitor = 0
-                terminal.akaw.AvisoBarra_MonitorDeEntrega = 1
-                terminal.akaw.AvisoMesas_MonitorDeEntrega = 1
-                terminal.akaw.FormaPago_ParaErrores = 1
-                terminal.akaw.DesactivarPagoDirectoConsumoPersonal = False
-                terminal.akaw.No_Cerrar_Turno_Si_Tickets_SDO_Pendientes = False
-                terminal.akaw.No_Cerrar_Dias_Si_Tickets_Aparcados = False
-                terminal.akaw.No_Cerrar_Dia_Si_Mesa_Con_Saldo = False
-                terminal.akaw.No_Cerrar_Dia_Si_Tickets_SDO_Pendientes = False
-                terminal.akaw.VisualizarEtiquetaComprobanteEnTpv = False
-                terminal.akaw.ImpAux_PresupuestosTpv = 0
-                terminal.akaw.Diseno_PresupuestosTpv = ""
+                terminal.DatosTerminal.Lunes_HoraInicial = DateTime.Today
+                terminal.DatosTerminal.Lunes_horaFinal = DateTime.Today
+                terminal.DatosTerminal.Martes_HoraInicial = DateTime.Today
+                terminal.DatosTerminal.Martes_HoraFinal = DateTime.Today
+                terminal.DatosTerminal.Miercoles_HoraInicial = DateTime.Today
+                terminal.DatosTerminal.Miercoles_HoraFinal = DateTime.Today
+                terminal.DatosTerminal.Jueves_HoraInicial = DateTime.Today
+                terminal.DatosTerminal.Jueves_HoraFinal = DateTime.Today
+                terminal.DatosTerminal.Viernes_HoraInicial = DateTime.Today
+                terminal.DatosTerminal.Viernes_HoraFinal = DateTime.Today
+                terminal.DatosTerminal.Sabado_HoraInicial = DateTime.Today
+                terminal.DatosTerminal.Sabado_HoraFinal = DateTime.Today
+                terminal.DatosTerminal.Domingo_HoraInicial = DateTime.Today
+                terminal.DatosTerminal.Domingo_HoraFinal = DateTime.Today
+                terminal.DatosTerminal.Texto_Consumicion = ""
+                terminal.DatosTerminal.Diseno_Guardarropa = "GRPMAT080.DIS"
+                terminal.DatosTerminal.Tipo_Impresion_Informes = 1
+                terminal.DatosTerminal.Opcion_PuestaACero_Perchas = 1
+                terminal.DatosTerminal.Opcion_PuestaACero_Consumiciones = 1
+                terminal.DatosTerminal.Enviar_Recaudacion_PorEmail_AlCierre = 0
+                terminal.DatosTerminal.Codigo_Config_Email = 0
+                terminal.DatosTerminal.Email_Destinatario = ""
+                terminal.DatosTerminal.Repartidor_PorDefecto = 0
+                terminal.DatosTerminal.Diseno_Bonos = "BONDRV080.DIS"
+                terminal.DatosTerminal.Peticion_FPEnTicketsSDO = False
+                terminal.DatosTerminal.Diseno_ChequeRegalo = "CHRDRV080.DIS"
+                terminal.DatosTerminal.DevoluIVA = False
+                terminal.DatosTerminal.Impresora_Pedidos_Almacen = 0
+                terminal.DatosTerminal.Forzar_Cliente_Empleado = False
+                terminal.DatosTerminal.AvisarSiClienteConTicketsPendientes = False
+                terminal.DatosTerminal.Impresora_DocumentosGestion = 0
+                terminal.DatosTerminal.BorrarDisplayDespuesDeTicket = False
+                terminal.DatosTerminal.Opcion_AnularApuntesCaja = 1
+                terminal.DatosTerminal.Vending_TipoCierre = 0
+                terminal.DatosTerminal.Vending_HoraCierreAutomatico = zSQL.FechaMinima()
+                terminal.DatosTerminal.Diseno_Encargos = "ENCMAT040.DIS"
+                terminal.DatosTerminal.Esperar_Avisos_Jalsavelnda = False
+                terminal.DatosTerminal.Diseno_Avisos_Cocina = ""
+                terminal.DatosTerminal.Enviar_Datos_Comunicaciones_Cierre_Turno = False
+                terminal.DatosTerminal.Enviar_Datos_Red_Cierre_Turno = False
+                terminal.DatosTerminal.Multiseleccion_Lineas = True
+                terminal.DatosTerminal.ImpAux_Imprimir_Aviso_Traspaso = False
+                terminal.DatosTerminal.ImpAux_Diseno_Aviso_Traspaso = ""
+                terminal.DatosTerminal.ImpAux_Imprimir_BaseFF = False
+                terminal.DatosTerminal.Perfil_ColoresTPV = 0
+                terminal.DatosTerminal.VisualizarOpcion_EnviosEmail = False
+                terminal.DatosTerminal.Pedir_Motivo_AnulacionesComprobante = False
+                terminal.DatosTerminal.Pedir_Motivo_AnulacionesCocina = False
+                terminal.DatosTerminal.Pedir_Cod_Informativo = False
+                terminal.DatosTerminal.Asignar_CPCli_A_CodInformativo = False
+                terminal.DatosTerminal.NumDias_AbrirCaja = 0
+                terminal.DatosTerminal.BloquearAperturaSiDiasSuperiores = False
+                terminal.DatosTerminal.MonitorDeEntrega_Activo = False
+                terminal.DatosTerminal.Direccion_MonitorDeEntrega = ""
+                terminal.DatosTerminal.ImpAux_TipoRecepcionAvisosMonitor = 0
+                terminal.DatosTerminal.AvisoBarra_MonitorDeEntrega = 1
+                terminal.DatosTerminal.AvisoMesas_MonitorDeEntrega = 1
+                terminal.DatosTerminal.FormaPago_ParaErrores = 1
+                terminal.DatosTerminal.DesactivarPagoDirectoConsumoPersonal = False
+                terminal.DatosTerminal.No_Cerrar_Turno_Si_Tickets_SDO_Pendientes = False
+                terminal.DatosTerminal.No_Cerrar_Dias_Si_Tickets_Aparcados = False
+                terminal.DatosTerminal.No_Cerrar_Dia_Si_Mesa_Con_Saldo = False
+                terminal.DatosTerminal.No_Cerrar_Dia_Si_Tickets_SDO_Pendientes = False
+                terminal.DatosTerminal.VisualizarEtiquetaComprobanteEnTpv = False
+                terminal.DatosTerminal.ImpAux_PresupuestosTpv = 0
+                terminal.DatosTerminal.Diseno_PresupuestosTpv = ""
                 Dim linea As Integer = 0
                 For campo = 177 To 185
                     If terminalFats.CampoCodigo(campo, 0) <> 0 Then
@@ -611,53 +611,53 @@ Partial Public Class ArticleImporter3
                 ' the row.
                 Do While Not terminal.Grabar(False, True, True, True)
                     Dim textoTerminal = "Terminal " & CStr(terminalFats.CampoCodigo(1, 0))
-                    For Each columnaError As DataColumn In terminal.akaw.GetColumnsInError
+                    For Each columnaError As DataColumn In terminal.DatosTerminal.GetColumnsInError
                         Dim nombreError = columnaError.ColumnName
                         Select Case nombreError
                             Case "Almacen_Salida"
-                                terminal.akaw.Almacen_Salida = 99
+                                terminal.DatosTerminal.Almacen_Salida = 99
                                 aitr(textoTerminal & " Código de Almacen: " & CStr(terminalFats.CampoCodigo(138, 0)) & " inexistente. Se configurará código genérico 99", 1)
                             Case "Codigo_Local"
-                                terminal.akaw.Codigo_Local = 99
+                                terminal.DatosTerminal.Codigo_Local = 99
                                 aitr(textoTerminal & " Código de local: " & CStr(terminalFats.CampoCodigo(137, 0)) & " inexistente, se configurará código de local genérico 99", 1)
                             Case "Forma_Pago1"
-                                terminal.akaw.Forma_Pago1 = 99
+                                terminal.DatosTerminal.Forma_Pago1 = 99
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(90, 0)) & " inexistente. Se configurará código genérico 99", 1)
                             Case "Forma_Pago2"
-                                terminal.akaw.Forma_Pago2 = 0
+                                terminal.DatosTerminal.Forma_Pago2 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(91, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago3"
-                                terminal.akaw.Forma_Pago3 = 0
+                                terminal.DatosTerminal.Forma_Pago3 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(92, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago4"
-                                terminal.akaw.Forma_Pago4 = 0
+                                terminal.DatosTerminal.Forma_Pago4 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(93, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago5"
-                                terminal.akaw.Forma_Pago5 = 0
+                                terminal.DatosTerminal.Forma_Pago5 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(94, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago6"
-                                terminal.akaw.Forma_Pago6 = 0
+                                terminal.DatosTerminal.Forma_Pago6 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(95, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago7"
-                                terminal.akaw.Forma_Pago7 = 0
+                                terminal.DatosTerminal.Forma_Pago7 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(96, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago8"
-                                terminal.akaw.Forma_Pago8 = 0
+                                terminal.DatosTerminal.Forma_Pago8 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(97, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago9"
-                                terminal.akaw.Forma_Pago9 = 0
+                                terminal.DatosTerminal.Forma_Pago9 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(98, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago10"
-                                terminal.akaw.Forma_Pago10 = 0
+                                terminal.DatosTerminal.Forma_Pago10 = 0
                                 aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(99, 0)) & " inexistente. Se omitirá", 1)
                             Case "Impresora_Cajon"
-                                terminal.akaw.Impresora_Cajon = 0
+                                terminal.DatosTerminal.Impresora_Cajon = 0
                                 aitr(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(86, 0)) & " inexistente. Se omitirá", 1)
                             Case "Impresora_Informes"
-                                terminal.akaw.Impresora_Informes = 0
+                                terminal.DatosTerminal.Impresora_Informes = 0
                                 aitr(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(87, 0)) & " inexistente. Se omitirá", 1)
                             Case "Impresora_Display"
-                                terminal.akaw.Impresora_Display = 0
+                                terminal.DatosTerminal.Impresora_Display = 0
                                 aitr(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(88, 0)) & " inexistente. Se omitirá", 1)
                             ' Any other column in error has no fallback. The message is logged at
                             ' levels 2 and 1, and Exit Do leaves the retry loop, so this terminal

@@ -73,34 +73,34 @@ Partial Public Class ArticleImporter3
                 '
                 ocCamarero.Nuevo(oDcFields.CampoCodigo(1))
                 '
-                ocCamarero.ahwa.Nombre = oDcFields.CampoString(3)
-                ocCamarero.ahwa.Direccion = oDcFields.CampoString(6)
-                ocCamarero.ahwa.Poblacion = oDcFields.CampoString(7)
-                ocCamarero.ahwa.Nif = oDcFields.CampoString(8)
-                ocCamarero.ahwa.Tel_Fijo = oDcFields.CampoString(9)
-                ocCamarero.ahwa.Tipo_Comision = oDcFields.CampoDecimal(4)
+                ocCamarero.EmployeeRow.Nombre = oDcFields.CampoString(3)
+                ocCamarero.EmployeeRow.Direccion = oDcFields.CampoString(6)
+                ocCamarero.EmployeeRow.Poblacion = oDcFields.CampoString(7)
+                ocCamarero.EmployeeRow.Nif = oDcFields.CampoString(8)
+                ocCamarero.EmployeeRow.Tel_Fijo = oDcFields.CampoString(9)
+                ocCamarero.EmployeeRow.Tipo_Comision = oDcFields.CampoDecimal(4)
 
                 If default_Perfiles Then
-                    ocCamarero.ahwa.Tipo_Empleado = 99
+                    ocCamarero.EmployeeRow.Tipo_Empleado = 99
                 Else
                     ' Type 99 is set before the lookup so an employee whose profile is not found
                     ' keeps the generic type.
-                    ocCamarero.ahwa.Tipo_Empleado = 99
+                    ocCamarero.EmployeeRow.Tipo_Empleado = 99
                     ' If several profile rows share the same C1, the last match's C16 wins.
                     For Each oDrPG In oDtHaRmPerfilesGastro.Select(String.Concat("C1='", oDcFields.CampoString(13), "'"))
-                        ocCamarero.ahwa.Tipo_Empleado = CDec(oDrPG("C16"))
+                        ocCamarero.EmployeeRow.Tipo_Empleado = CDec(oDrPG("C16"))
                     Next
 
                 End If
 
-                ocCamarero.ahwa.PassWord = oDcFields.CampoString(11)
-                ocCamarero.ahwa.Activar_PassWord = oDcFields.CampoLogico(12)
+                ocCamarero.EmployeeRow.PassWord = oDcFields.CampoString(11)
+                ocCamarero.EmployeeRow.Activar_PassWord = oDcFields.CampoLogico(12)
                 ' Both password switches take the same source flag, so they always agree after
                 ' import.
-                ocCamarero.ahwa.Activar_passWord_Presencia = oDcFields.CampoLogico(12)
-                ocCamarero.ahwa.Con_Presencia = oDcFields.CampoLogico(14)
-                ocCamarero.ahwa.Zurdo = oDcFields.CampoLogico(15)
-                ocCamarero.ahwa.Codigo_Pulsera = oDcFields.CampoString(16)
+                ocCamarero.EmployeeRow.Activar_passWord_Presencia = oDcFields.CampoLogico(12)
+                ocCamarero.EmployeeRow.Con_Presencia = oDcFields.CampoLogico(14)
+                ocCamarero.EmployeeRow.Zurdo = oDcFields.CampoLogico(15)
+                ocCamarero.EmployeeRow.Codigo_Pulsera = oDcFields.CampoString(16)
 
                 Try
 
@@ -117,145 +117,145 @@ Partial Public Class ArticleImporter3
                     Imagen_Partial_Temp = ""
                 End Try
 
-                ocCamarero.ahwa.Ruta_Grafico = Imagen_Partial_Temp
+                ocCamarero.EmployeeRow.Ruta_Grafico = Imagen_Partial_Temp
                 '
-                ocCamarero.ahwa.Nombre_Abrev1 = oDcFields.CampoString(18)
-                ocCamarero.ahwa.Nombre_Abrev2 = oDcFields.CampoString(19)
+                ocCamarero.EmployeeRow.Nombre_Abrev1 = oDcFields.CampoString(18)
+                ocCamarero.EmployeeRow.Nombre_Abrev2 = oDcFields.CampoString(19)
                 '
-                ocCamarero.ahwa.Opc_AnularLinea = oDcFields.CampoLogico(21)
-                ocCamarero.ahwa.Opc_DtoLinea = oDcFields.CampoLogico(22)
-                ocCamarero.ahwa.Opc_Cobros = oDcFields.CampoLogico(23)
-                ocCamarero.ahwa.Opc_OtrasOpciones = oDcFields.CampoLogico(24)
-                ocCamarero.ahwa.Opc_TicketsFactura = oDcFields.CampoLogico(25)
-                ocCamarero.ahwa.Opc_TraspasoMesas = oDcFields.CampoLogico(26)
-                ocCamarero.ahwa.Opc_BorrarTicket = oDcFields.CampoLogico(27)
-                ocCamarero.ahwa.Opc_Invitacion = oDcFields.CampoLogico(28)
-                ocCamarero.ahwa.Opc_Dto = oDcFields.CampoLogico(29)
-                ocCamarero.ahwa.Opc_Propina = oDcFields.CampoLogico(30)
-                ocCamarero.ahwa.Opc_Cajon = oDcFields.CampoLogico(31)
-                ocCamarero.ahwa.Opc_TransferenciaPago = oDcFields.CampoLogico(32)
-                ocCamarero.ahwa.Opc_RepetirTicket = oDcFields.CampoLogico(33)
-                ocCamarero.ahwa.Opc_Caja = oDcFields.CampoLogico(34)
-                ocCamarero.ahwa.Opc_Personal = oDcFields.CampoLogico(35)
-                ocCamarero.ahwa.Opc_AbonoTicket = oDcFields.CampoLogico(36)
-                ocCamarero.ahwa.Opc_Utilidades = oDcFields.CampoLogico(37)
-                ocCamarero.ahwa.Opc_Precio = oDcFields.CampoLogico(38)
-                ocCamarero.ahwa.Opc_Comprobante = oDcFields.CampoLogico(39)
-                ocCamarero.ahwa.Opc_DividirFactura = oDcFields.CampoLogico(40)
-                ocCamarero.ahwa.Opc_Regalo = oDcFields.CampoLogico(42)
-                ocCamarero.ahwa.Opc_SepararFacturas = oDcFields.CampoLogico(43)
+                ocCamarero.EmployeeRow.Opc_AnularLinea = oDcFields.CampoLogico(21)
+                ocCamarero.EmployeeRow.Opc_DtoLinea = oDcFields.CampoLogico(22)
+                ocCamarero.EmployeeRow.Opc_Cobros = oDcFields.CampoLogico(23)
+                ocCamarero.EmployeeRow.Opc_OtrasOpciones = oDcFields.CampoLogico(24)
+                ocCamarero.EmployeeRow.Opc_TicketsFactura = oDcFields.CampoLogico(25)
+                ocCamarero.EmployeeRow.Opc_TraspasoMesas = oDcFields.CampoLogico(26)
+                ocCamarero.EmployeeRow.Opc_BorrarTicket = oDcFields.CampoLogico(27)
+                ocCamarero.EmployeeRow.Opc_Invitacion = oDcFields.CampoLogico(28)
+                ocCamarero.EmployeeRow.Opc_Dto = oDcFields.CampoLogico(29)
+                ocCamarero.EmployeeRow.Opc_Propina = oDcFields.CampoLogico(30)
+                ocCamarero.EmployeeRow.Opc_Cajon = oDcFields.CampoLogico(31)
+                ocCamarero.EmployeeRow.Opc_TransferenciaPago = oDcFields.CampoLogico(32)
+                ocCamarero.EmployeeRow.Opc_RepetirTicket = oDcFields.CampoLogico(33)
+                ocCamarero.EmployeeRow.Opc_Caja = oDcFields.CampoLogico(34)
+                ocCamarero.EmployeeRow.Opc_Personal = oDcFields.CampoLogico(35)
+                ocCamarero.EmployeeRow.Opc_AbonoTicket = oDcFields.CampoLogico(36)
+                ocCamarero.EmployeeRow.Opc_Utilidades = oDcFields.CampoLogico(37)
+                ocCamarero.EmployeeRow.Opc_Precio = oDcFields.CampoLogico(38)
+                ocCamarero.EmployeeRow.Opc_Comprobante = oDcFields.CampoLogico(39)
+                ocCamarero.EmployeeRow.Opc_DividirFactura = oDcFields.CampoLogico(40)
+                ocCamarero.EmployeeRow.Opc_Regalo = oDcFields.CampoLogico(42)
+                ocCamarero.EmployeeRow.Opc_SepararFacturas = oDcFields.CampoLogico(43)
                 '
                 Select Case oDcFields.CampoDecimal(20)
                     Case 1
-                        ocCamarero.ahwa.Supervisor = True
+                        ocCamarero.EmployeeRow.Supervisor = True
                     Case 2
-                        ocCamarero.ahwa.Supervisor = False
+                        ocCamarero.EmployeeRow.Supervisor = False
                     Case 3
-                        ocCamarero.ahwa.Supervisor = True
+                        ocCamarero.EmployeeRow.Supervisor = True
                 End Select
                 '
-                ocCamarero.ahwa.Opc_AbonoPorLinea = oDcFields.CampoLogico(48)
-                ocCamarero.ahwa.Opc_AnularLineaCocina = oDcFields.CampoLogico(50)
-                ocCamarero.ahwa.Opc_ModificarPrecio = oDcFields.CampoLogico(51)
-                ocCamarero.ahwa.Opc_ConsultaSaldo = oDcFields.CampoLogico(47)
-                ocCamarero.ahwa.Opc_CargaTarjeta = oDcFields.CampoLogico(46)
-                ocCamarero.ahwa.Opc_Encargos = oDcFields.CampoLogico(45)
+                ocCamarero.EmployeeRow.Opc_AbonoPorLinea = oDcFields.CampoLogico(48)
+                ocCamarero.EmployeeRow.Opc_AnularLineaCocina = oDcFields.CampoLogico(50)
+                ocCamarero.EmployeeRow.Opc_ModificarPrecio = oDcFields.CampoLogico(51)
+                ocCamarero.EmployeeRow.Opc_ConsultaSaldo = oDcFields.CampoLogico(47)
+                ocCamarero.EmployeeRow.Opc_CargaTarjeta = oDcFields.CampoLogico(46)
+                ocCamarero.EmployeeRow.Opc_Encargos = oDcFields.CampoLogico(45)
                 ' From here on the fields have no source column and get fixed values. Only
                 ' Empleado_Vendedor and Acceso_Informes are switched on.
-                ocCamarero.ahwa.Codigo_Postal = ""
+                ocCamarero.EmployeeRow.Codigo_Postal = ""
                 '
-                ocCamarero.ahwa.Tel_Movil = ""
-                ocCamarero.ahwa.E_Mail = ""
-                ocCamarero.ahwa.Opc_Recargo = False
-                ocCamarero.ahwa.Opc_Reservas = False
-                ocCamarero.ahwa.Opc_VerBorrarCaja = False
-                ocCamarero.ahwa.Opc_Informes = False
-                ocCamarero.ahwa.Opc_ConsultaDocumentos = False
-                ocCamarero.ahwa.Opc_ApuntesCaja = False
-                ocCamarero.ahwa.Opc_Cierres = False
-                ocCamarero.ahwa.Opc_Arqueo = False
-                ocCamarero.ahwa.Opc_ImpArqueoCiego = False
-                ocCamarero.ahwa.Opc_ImpArqueoGeneral = False
-                ocCamarero.ahwa.Opc_ImpArqueoSimple = False
-                ocCamarero.ahwa.Opc_ImpArqueoUnaSolaVez = False
-                ocCamarero.ahwa.Opc_CerrarTurno = False
-                ocCamarero.ahwa.Opc_CerrarDia = False
-                ocCamarero.ahwa.Opc_ConfInformesAut = False
-                ocCamarero.ahwa.Opc_LiquidacionCamareros = False
-                ocCamarero.ahwa.Opc_ConceptosCaja = False
-                ocCamarero.ahwa.Opc_EnvioSMS = False
-                ocCamarero.ahwa.Opc_Deposito = False
-                ocCamarero.ahwa.Opc_CajonEnCaja = False
-                ocCamarero.ahwa.Opc_AnularApunte = False
-                ocCamarero.ahwa.Opc_NoBorrar_SiComprobante = False
-                ocCamarero.ahwa.Opc_AnularLineaComandaAparcada = False
-                ocCamarero.ahwa.Opc_VariarUniComprobante = False
-                ocCamarero.ahwa.Opc_Fra_Rectificativas = False
-                ocCamarero.ahwa.Empleado_Vendedor = True
-                ocCamarero.ahwa.Supervisor_CP = False
-                ocCamarero.ahwa.Observaciones = ""
-                ocCamarero.ahwa.Handy_Modif_Precio = False
-                ocCamarero.ahwa.Handy_Unidades_Negativas = False
-                ocCamarero.ahwa.Handy_Anular_Linea_Envio_Cocina = False
-                ocCamarero.ahwa.Handy_VariarUniEnviadasCocina = False
-                ocCamarero.ahwa.Handy_Anular_Linea = False
-                ocCamarero.ahwa.Handy_Traspaso_Mesas = False
-                ocCamarero.ahwa.Handy_Invitacion = False
-                ocCamarero.ahwa.Handy_Anular_Linea_Comprobante = False
-                ocCamarero.ahwa.Handy_AnularLineaComandaAparcada = False
-                ocCamarero.ahwa.Handy_VariarUniComprobante = False
-                ocCamarero.ahwa.Handy_Emitir_Ticket = False
-                ocCamarero.ahwa.Handy_Emitir_Comprobante = False
-                ocCamarero.ahwa.Acceso_Informes = True
-                ocCamarero.ahwa.RestriccCambioFechaInf = False
-                ocCamarero.ahwa.Opc_Cierres_Centralizados = False
-                ocCamarero.ahwa.Opc_InformesAutomaticos = False
-                ocCamarero.ahwa.Opc_Planning = False
-                ocCamarero.ahwa.Opc_Rtf_FichasTecnicas = False
-                ocCamarero.ahwa.Handy_P1_P5 = False
-                ocCamarero.ahwa.Handy_SepararComanda = False
-                ocCamarero.ahwa.Opc_UtilidadExterna = False
-                ocCamarero.ahwa.Opc_ModifArqueoUnaVez = False
-                ocCamarero.ahwa.Opc_Arreglos = False
-                ocCamarero.ahwa.Opc_ReservasTyC = False
-                ocCamarero.ahwa.Opc_ChequeRegalo = False
-                ocCamarero.ahwa.Opc_UtilidadesCajonAut = False
-                ocCamarero.ahwa.Opc_ResumenSaldos = False
-                ocCamarero.ahwa.Opc_DesconexionHandys = False
-                ocCamarero.ahwa.Opc_VariarUniEnviadasCocina = False
-                ocCamarero.ahwa.Opc_VariarPrecioComprobante = False
-                ocCamarero.ahwa.Handy_VariarPrecioComprobante = False
-                ocCamarero.ahwa.Impresora_Cajon = 0
-                ocCamarero.ahwa.Opc_BorradorGuardarropa = False
-                ocCamarero.ahwa.Opc_BorradorConsumiciones = False
-                ocCamarero.ahwa.Permiso_Para_Modificar_CP = False
-                ocCamarero.ahwa.Handy_Anular_SubLineaComandaAparcada = False
-                ocCamarero.ahwa.Handy_Anular_SubLineaEmisionComprobante = False
-                ocCamarero.ahwa.Handy_Anular_SubLineaEnviadaCocina = False
-                ocCamarero.ahwa.Opc_Anular_SubLineaComandaAparcada = False
-                ocCamarero.ahwa.Opc_Anular_SubLineaEmisionComprobante = False
-                ocCamarero.ahwa.Opc_Anular_SubLineaEnviadaCocina = False
-                ocCamarero.ahwa.Opc_ReabrirTurnos = False
-                ocCamarero.ahwa.Opc_ModificarClientes = False
-                ocCamarero.ahwa.Opc_EstadisticaVentas = False
+                ocCamarero.EmployeeRow.Tel_Movil = ""
+                ocCamarero.EmployeeRow.E_Mail = ""
+                ocCamarero.EmployeeRow.Opc_Recargo = False
+                ocCamarero.EmployeeRow.Opc_Reservas = False
+                ocCamarero.EmployeeRow.Opc_VerBorrarCaja = False
+                ocCamarero.EmployeeRow.Opc_Informes = False
+                ocCamarero.EmployeeRow.Opc_ConsultaDocumentos = False
+                ocCamarero.EmployeeRow.Opc_ApuntesCaja = False
+                ocCamarero.EmployeeRow.Opc_Cierres = False
+                ocCamarero.EmployeeRow.Opc_Arqueo = False
+                ocCamarero.EmployeeRow.Opc_ImpArqueoCiego = False
+                ocCamarero.EmployeeRow.Opc_ImpArqueoGeneral = False
+                ocCamarero.EmployeeRow.Opc_ImpArqueoSimple = False
+                ocCamarero.EmployeeRow.Opc_ImpArqueoUnaSolaVez = False
+                ocCamarero.EmployeeRow.Opc_CerrarTurno = False
+                ocCamarero.EmployeeRow.Opc_CerrarDia = False
+                ocCamarero.EmployeeRow.Opc_ConfInformesAut = False
+                ocCamarero.EmployeeRow.Opc_LiquidacionCamareros = False
+                ocCamarero.EmployeeRow.Opc_ConceptosCaja = False
+                ocCamarero.EmployeeRow.Opc_EnvioSMS = False
+                ocCamarero.EmployeeRow.Opc_Deposito = False
+                ocCamarero.EmployeeRow.Opc_CajonEnCaja = False
+                ocCamarero.EmployeeRow.Opc_AnularApunte = False
+                ocCamarero.EmployeeRow.Opc_NoBorrar_SiComprobante = False
+                ocCamarero.EmployeeRow.Opc_AnularLineaComandaAparcada = False
+                ocCamarero.EmployeeRow.Opc_VariarUniComprobante = False
+                ocCamarero.EmployeeRow.Opc_Fra_Rectificativas = False
+                ocCamarero.EmployeeRow.Empleado_Vendedor = True
+                ocCamarero.EmployeeRow.Supervisor_CP = False
+                ocCamarero.EmployeeRow.Observaciones = ""
+                ocCamarero.EmployeeRow.Handy_Modif_Precio = False
+                ocCamarero.EmployeeRow.Handy_Unidades_Negativas = False
+                ocCamarero.EmployeeRow.Handy_Anular_Linea_Envio_Cocina = False
+                ocCamarero.EmployeeRow.Handy_VariarUniEnviadasCocina = False
+                ocCamarero.EmployeeRow.Handy_Anular_Linea = False
+                ocCamarero.EmployeeRow.Handy_Traspaso_Mesas = False
+                ocCamarero.EmployeeRow.Handy_Invitacion = False
+                ocCamarero.EmployeeRow.Handy_Anular_Linea_Comprobante = False
+                ocCamarero.EmployeeRow.Handy_AnularLineaComandaAparcada = False
+                ocCamarero.EmployeeRow.Handy_VariarUniComprobante = False
+                ocCamarero.EmployeeRow.Handy_Emitir_Ticket = False
+                ocCamarero.EmployeeRow.Handy_Emitir_Comprobante = False
+                ocCamarero.EmployeeRow.Acceso_Informes = True
+                ocCamarero.EmployeeRow.RestriccCambioFechaInf = False
+                ocCamarero.EmployeeRow.Opc_Cierres_Centralizados = False
+                ocCamarero.EmployeeRow.Opc_InformesAutomaticos = False
+                ocCamarero.EmployeeRow.Opc_Planning = False
+                ocCamarero.EmployeeRow.Opc_Rtf_FichasTecnicas = False
+                ocCamarero.EmployeeRow.Handy_P1_P5 = False
+                ocCamarero.EmployeeRow.Handy_SepararComanda = False
+                ocCamarero.EmployeeRow.Opc_UtilidadExterna = False
+                ocCamarero.EmployeeRow.Opc_ModifArqueoUnaVez = False
+                ocCamarero.EmployeeRow.Opc_Arreglos = False
+                ocCamarero.EmployeeRow.Opc_ReservasTyC = False
+                ocCamarero.EmployeeRow.Opc_ChequeRegalo = False
+                ocCamarero.EmployeeRow.Opc_UtilidadesCajonAut = False
+                ocCamarero.EmployeeRow.Opc_ResumenSaldos = False
+                ocCamarero.EmployeeRow.Opc_DesconexionHandys = False
+                ocCamarero.EmployeeRow.Opc_VariarUniEnviadasCocina = False
+                ocCamarero.EmployeeRow.Opc_VariarPrecioComprobante = False
+                ocCamarero.EmployeeRow.Handy_VariarPrecioComprobante = False
+                ocCamarero.EmployeeRow.Impresora_Cajon = 0
+                ocCamarero.EmployeeRow.Opc_BorradorGuardarropa = False
+                ocCamarero.EmployeeRow.Opc_BorradorConsumiciones = False
+                ocCamarero.EmployeeRow.Permiso_Para_Modificar_CP = False
+                ocCamarero.EmployeeRow.Handy_Anular_SubLineaComandaAparcada = False
+                ocCamarero.EmployeeRow.Handy_Anular_SubLineaEmisionComprobante = False
+                ocCamarero.EmployeeRow.Handy_Anular_SubLineaEnviadaCocina = False
+                ocCamarero.EmployeeRow.Opc_Anular_SubLineaComandaAparcada = False
+                ocCamarero.EmployeeRow.Opc_Anular_SubLineaEmisionComprobante = False
+                ocCamarero.EmployeeRow.Opc_Anular_SubLineaEnviadaCocina = False
+                ocCamarero.EmployeeRow.Opc_ReabrirTurnos = False
+                ocCamarero.EmployeeRow.Opc_ModificarClientes = False
+                ocCamarero.EmployeeRow.Opc_EstadisticaVentas = False
                 ' Working-day type 1 with every daily and agreed hour at 0.
-                ocCamarero.ahwa.TipoJornada_CP = 1
-                ocCamarero.ahwa.Horas_LunesCP = 0
-                ocCamarero.ahwa.Horas_MartesCP = 0
-                ocCamarero.ahwa.Horas_MiercolesCP = 0
-                ocCamarero.ahwa.Horas_JuevesCP = 0
-                ocCamarero.ahwa.Horas_ViernesCP = 0
-                ocCamarero.ahwa.Horas_SabadoCP = 0
-                ocCamarero.ahwa.Horas_DomingoCP = 0
-                ocCamarero.ahwa.TotalHoras = 0
-                ocCamarero.ahwa.HorasPactadas_LuneasCP = 0
-                ocCamarero.ahwa.HorasPactadas_MartesCP = 0
-                ocCamarero.ahwa.HorasPactadas_MiercolesCP = 0
-                ocCamarero.ahwa.HorasPactadas_JuevesCP = 0
-                ocCamarero.ahwa.HorasPactadas_ViernesCP = 0
-                ocCamarero.ahwa.HorasPactadas_SabadoCP = 0
-                ocCamarero.ahwa.HorasPactadas_DomingoCP = 0
-                ocCamarero.ahwa.TotalHorasParciales = 0
+                ocCamarero.EmployeeRow.TipoJornada_CP = 1
+                ocCamarero.EmployeeRow.Horas_LunesCP = 0
+                ocCamarero.EmployeeRow.Horas_MartesCP = 0
+                ocCamarero.EmployeeRow.Horas_MiercolesCP = 0
+                ocCamarero.EmployeeRow.Horas_JuevesCP = 0
+                ocCamarero.EmployeeRow.Horas_ViernesCP = 0
+                ocCamarero.EmployeeRow.Horas_SabadoCP = 0
+                ocCamarero.EmployeeRow.Horas_DomingoCP = 0
+                ocCamarero.EmployeeRow.TotalHoras = 0
+                ocCamarero.EmployeeRow.HorasPactadas_LuneasCP = 0
+                ocCamarero.EmployeeRow.HorasPactadas_MartesCP = 0
+                ocCamarero.EmployeeRow.HorasPactadas_MiercolesCP = 0
+                ocCamarero.EmployeeRow.HorasPactadas_JuevesCP = 0
+                ocCamarero.EmployeeRow.HorasPactadas_ViernesCP = 0
+                ocCamarero.EmployeeRow.HorasPactadas_SabadoCP = 0
+                ocCamarero.EmployeeRow.HorasPactadas_DomingoCP = 0
+                ocCamarero.EmployeeRow.TotalHorasParciales = 0
 
 
                 ' All options are False for every employee, so each employee gets the same
@@ -270,24 +270,24 @@ Partial Public Class ArticleImporter3
                 ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_Reservas_Mesas, False)
                 ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_al_Mantenimiento_de_Clientes, False)
 
-                ocCamarero.ahwa.NuevosPermisos = ocPerfilEmpleado.Label
+                ocCamarero.EmployeeRow.NuevosPermisos = ocPerfilEmpleado.Label
 
-                ocCamarero.ahwa.PerfilInformes = 0
-                ocCamarero.ahwa.SoloInformesDelPerfil = False
-                ocCamarero.ahwa.SoloAccesoInformesBackOfficeWeb = False
+                ocCamarero.EmployeeRow.PerfilInformes = 0
+                ocCamarero.EmployeeRow.SoloInformesDelPerfil = False
+                ocCamarero.EmployeeRow.SoloAccesoInformesBackOfficeWeb = False
 
-                ocCamarero.ahwa.Inicio_Cta_IBAN = ""
-                ocCamarero.ahwa.Cuenta_Corriente = ""
-                ocCamarero.ahwa.BIC = ""
+                ocCamarero.EmployeeRow.Inicio_Cta_IBAN = ""
+                ocCamarero.EmployeeRow.Cuenta_Corriente = ""
+                ocCamarero.EmployeeRow.BIC = ""
 
                 ' Copies the name assigned above, so this must stay after Nombre is set.
-                ocCamarero.ahwa.Nombre_ListadosControlPresencia = ocCamarero.ahwa.Nombre
+                ocCamarero.EmployeeRow.Nombre_ListadosControlPresencia = ocCamarero.EmployeeRow.Nombre
 
-                ocCamarero.ahwa.CodigoEmpleado_Timenet = ""
+                ocCamarero.EmployeeRow.CodigoEmpleado_Timenet = ""
 
-                ocCamarero.ahwa.Nexus_StaffId = 0
-                ocCamarero.ahwa.Nexus_StaffName = ""
-                ocCamarero.ahwa.Nexus_StaffReviewsURL = ""
+                ocCamarero.EmployeeRow.Nexus_StaffId = 0
+                ocCamarero.EmployeeRow.Nexus_StaffName = ""
+                ocCamarero.EmployeeRow.Nexus_StaffReviewsURL = ""
 
                 ' Each failed save is retried after patching known bad columns. An employee type
                 ' is replaced by 99 and a password by "0000". Any other bad column skips the
@@ -296,7 +296,7 @@ Partial Public Class ArticleImporter3
 
                     Dim Columnas_Mal() As System.Data.DataColumn
 
-                    Columnas_Mal = ocCamarero.ahwa.GetColumnsInError()
+                    Columnas_Mal = ocCamarero.EmployeeRow.GetColumnsInError()
 
                     ' A failure with no column in error is not a field problem, so the whole
                     ' import stops with the exception text. Employees saved earlier in the loop
@@ -311,10 +311,10 @@ Partial Public Class ArticleImporter3
                         Select Case Columna.ColumnName
 
                             Case "Tipo_Empleado"
-                                ocCamarero.ahwa.Tipo_Empleado = 99
+                                ocCamarero.EmployeeRow.Tipo_Empleado = 99
                                 aitr("Tipo de Empleado inexistente, se asignará tipo genérico (código 99)", 1)
                             Case "PassWord"
-                                ocCamarero.ahwa.PassWord = "0000"
+                                ocCamarero.EmployeeRow.PassWord = "0000"
                                 aitr("Password de Camarero incorrecto, se asignará 0000 por defecto", 1)
                             Case Else
                                 aitr("Camarero " & oDcFields.CampoCodigo(1) & " no generado." & ocCamarero.CadenaExcepcion, 2)

@@ -71,7 +71,7 @@ Partial Public Class BalanceImporter
         Dim dr As DataRow
 
         'FICHERO BALANZAS VIEJAS
-        If scaleModel = ScaleHeaderValidator.chu.Scale Then
+        If scaleModel = ScaleHeaderValidator.TipoFicheroBalanza.Scale Then
             Dim long_codigo As Integer
             Dim long_linea As Integer
             Dim long_linea_extra As Integer
@@ -188,7 +188,7 @@ Partial Public Class BalanceImporter
         End If
 
         'CARGA FICHERO BALANZAS NUEVAS
-        If scaleModel = ScaleHeaderValidator.chu.Scale2 Then
+        If scaleModel = ScaleHeaderValidator.TipoFicheroBalanza.Scale2 Then
 
             Dim campos As String()
             Dim arr_texto() As String = Split(texto_fichero, vbNewLine)

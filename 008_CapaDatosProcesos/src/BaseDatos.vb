@@ -2,6 +2,45 @@ Partial Public Class ExportLineBuilder
     Inherits CapaUtil.zMantenimiento
 
     ''' <summary>
+    ''' One article of the export file, as BuildLine lays it out.
+    ''' </summary>
+    Public Structure ExportRecord
+        Public ProductCode As String
+        Public RegisterDate As Date
+        Public GroupCode As String
+        Public SubgroupCode As String
+        Public Description As String
+        Public SupplierCode As String
+        Public TaxRate1 As Decimal
+        Public TaxRate2 As Decimal
+        Public Unit As String
+        Public TaxType As String
+        Public FamilyCode As String
+        Public WeighFlag As String
+        Public Price1 As Decimal
+        Public Price2 As Decimal
+        Public Price3 As Decimal
+        Public HasOffer As Boolean
+        Public OfferActive As String
+        Public OfferStartDate As Date
+        Public OfferEndDate As Date
+        Public OfferCost As Decimal
+        Public OfferPrice As Decimal
+        Public IsPromotion As Boolean
+        Public ValidFrom As Date
+        Public ValidTo As Date
+        Public UseCustomer As Integer
+        Public Rate As Decimal
+        Public CreatedBy As String
+        Public ModifiedBy As String
+        Public UseCompanyConcept As Boolean
+        Public SocialCode As String
+        Public Concept As String
+        Public UsesAlternateCodes As Boolean
+        Public Category As String
+    End Structure
+
+    ''' <summary>
     ''' Builds one export line by position. Each field is trimmed, padded to its width and then cut
     ''' to it, so no value can shift the fields after it, and text that is too long loses its
     ''' right-hand end. Changing any width or adding a field moves every later field. String fields
@@ -530,6 +569,38 @@ End Class
 
 Partial Public Class GroupHeaderValidator2
     Inherits CapaUtil.zMantenimiento
+
+    Public GroupSettings As CapaDatos.DsDefinicionMenu.DefinicionMenuRow
+    ' When False, ValidateGroup accepts any group code without looking it up.
+    Public ValidarGrupos As Boolean
+
+    ''' <summary>
+    ''' Menu definition: the header and, with ConPlatos, its dishes in line table 1.
+    ''' </summary>
+    Public Sub New(ByVal ConPlatos As Boolean, ByVal ValidarGrupos As Boolean)
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsDefinicionMenu.DefinicionMenuDataTable)
+        If ConPlatos Then EnlaceLineas(1, New CapaDatos.DsDefinicionMenu.DefinicionMenu_PlatosDataTable)
+        Me.ValidarGrupos = ValidarGrupos
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        GroupSettings = dr
+    End Sub
+
+    ''' <summary>
+    ''' Returns the message for group slot Slot: empty when the code is 0 or a menu group with
+    ''' that code exists.
+    ''' </summary>
+    Private Function ValidateGroup(ByVal Slot As Integer, ByVal CodGrupo As Decimal) As String
+        If CodGrupo = 0 OrElse Not ValidarGrupos Then Return ""
+        Using ta As New CapaUtil.zTableAdapter
+            Dim Parametros As New List(Of SqlClient.SqlParameter)
+            Parametros.Add(New SqlClient.SqlParameter("@Codigo", CodGrupo))
+            If CInt(ta.EjecutarEscalarConParametros("SELECT COUNT(*) FROM GruposMenu WHERE Codigo = @Codigo", Parametros)) > 0 Then Return ""
+        End Using
+        Return String.Format("Grupo {0}: el grupo de menú {1} no existe.", Slot, CodGrupo)
+    End Function
 
     ''' <summary>
     ''' Each of the nine group columns is passed to ValidateGroup with its slot number. Only the

@@ -25,7 +25,7 @@ Partial Public Class CashClosing
 
         ' Print setup for this terminal runs before any check, so it happens even when the method
         ' returns False.
-        ParameterListing.ConfigurarImpresion(Turno.Terminal.Codigo, False, 0, 0, 0, ParameterListing.PrintMode.Normal)
+        ParameterListing.ConfigurarImpresion(Turno.DatosTerminal.Codigo, False, 0, 0, 0, ParameterListing.PrintMode.Normal)
 
         ' A ruTicket above zero is passed to every report as its text. Zero or less sends "T", the
         ' same literal passed right after it in every listing call.
@@ -508,7 +508,7 @@ Partial Public Class CashClosing
         Dim sLicenciasSinAncho As String
         ' The licence check runs whatever a is. Any non-empty text returned is the message shown,
         ' and nothing has been printed when it fails.
-        sLicenciasSinAncho = WaiterPermissions.LicenciasImpresionesAutomaticas("T", Turno.Terminal.Codigo, Turno.Terminal.Codigo)
+        sLicenciasSinAncho = WaiterPermissions.LicenciasImpresionesAutomaticas("T", Turno.DatosTerminal.Codigo, Turno.DatosTerminal.Codigo)
         If sLicenciasSinAncho <> "" Then
             zInterCU.MessageBoxOk(sLicenciasSinAncho, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Normal, 0, False)
             Return False
@@ -536,13 +536,13 @@ Partial Public Class CashClosing
         ' pDevolver and pSoloCaja False. The report loop below is not gated by CalculoVentas.
         If CalculoVentas() > 0 Then
             If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.Arqueo_Caja AndAlso pDevolver <> "" AndAlso Not pSoloCaja Then
-                DataModels.ListadoNormal(23, oArqueo, Turno.Terminal.Codigo, Turno.Terminal.Codigo, FechaArqueo, FechaArqueo, pDevolver, "T", True, False, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
+                DataModels.ListadoNormal(23, oArqueo, Turno.DatosTerminal.Codigo, Turno.DatosTerminal.Codigo, FechaArqueo, FechaArqueo, pDevolver, "T", True, False, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
             End If
 
             ' Listings 23 and 936 take the same arguments and are gated independently, so both can
             ' print.
             If UsuarioFamiliasAutorizadasLook.FamiliasAutorizadas.ArqueoCaja_ConCajon AndAlso pDevolver <> "" AndAlso Not pSoloCaja Then
-                DataModels.ListadoNormal(936, oArqueo, Turno.Terminal.Codigo, Turno.Terminal.Codigo, FechaArqueo, FechaArqueo, pDevolver, "T", True, False, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
+                DataModels.ListadoNormal(936, oArqueo, Turno.DatosTerminal.Codigo, Turno.DatosTerminal.Codigo, FechaArqueo, FechaArqueo, pDevolver, "T", True, False, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
             End If
         End If
 
@@ -566,7 +566,7 @@ Partial Public Class CashClosing
 
                 ' Reports get pUnidades and True as the tenth argument, where the cash-count
                 ' listings pass pDevolver and False.
-                DataModels.ListadoNormal(aFichero(j), oArqueo, Turno.Terminal.Codigo, Turno.Terminal.Codigo, FechaArqueo, FechaArqueo, pUnidades, "T", True, True, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
+                DataModels.ListadoNormal(aFichero(j), oArqueo, Turno.DatosTerminal.Codigo, Turno.DatosTerminal.Codigo, FechaArqueo, FechaArqueo, pUnidades, "T", True, True, False, Nothing, 0, ReportUtilCRXI.EnumTipoFicheroExportacionCrystal.Ninguno)
 
             End If
         Next

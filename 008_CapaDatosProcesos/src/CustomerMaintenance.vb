@@ -1,6 +1,68 @@
 Partial Public Class CustomerMaintenance
     Inherits CapaUtil.zMantenimiento
 
+    Public CustomerRow As CapaDatos.DsClientes.ClientesRow
+
+    ' Simplified entry skips the lookups of payment form, sales rep, zone and tax code.
+    Public isSimplifiedEntry As Boolean
+    ' Groups of customer data the screen shows; a group left off gets its dates cleared on a new
+    ' customer.
+    Public enableEmployeeOptions As Boolean
+    Public enableShippingData As Boolean
+    Public enableEquivalenceSurcharge As Boolean
+    Public enableCreditData As Boolean
+    Public enableBankData As Boolean
+    Public enableInvoiceByEmployee As Boolean
+    Public enableTpvOffers As Boolean
+    Public defaultsApplied As Boolean
+
+    ' Entry cards as read from disk, and the card change still to be confirmed for each slot.
+    Public previousEntryCard1 As Decimal
+    Public previousEntryCard2 As Decimal
+    Public previousEntryCard3 As Decimal
+    Public previousEntryCard4 As Decimal
+    Public previousEntryCard5 As Decimal
+    Public pendingEntryCard1 As Object
+    Public pendingEntryCard2 As Object
+    Public pendingEntryCard3 As Object
+    Public pendingEntryCard4 As Object
+    Public pendingEntryCard5 As Object
+
+    Public Event BeforeChange(ByRef allowChange As Boolean)
+
+    ''' <summary>
+    ''' Line tables: 1 employees, 2 agreed article prices, 3 branches, 4 contact people. Each flag
+    ''' links its table; the last one starts in simplified entry.
+    ''' </summary>
+    Public Sub New(ByVal ConEmpleados As Boolean, ByVal ConPreciosPactados As Boolean, ByVal ConDelegaciones As Boolean,
+                   ByVal ConPersonasContacto As Boolean, ByVal AltaSimplificada As Boolean)
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsClientes.ClientesDataTable)
+        If ConEmpleados Then EnlaceLineas(1, New CapaDatos.DsClientes.Cliente_EmpleadosDataTable)
+        If ConPreciosPactados Then EnlaceLineas(2, New CapaDatos.DsClientes.Clientes_PreciosPactadosArticulosDataTable)
+        If ConDelegaciones Then EnlaceLineas(3, New CapaDatos.DsClientes.Clientes_DelegacionesDataTable)
+        If ConPersonasContacto Then EnlaceLineas(4, New CapaDatos.DsClientes.Clientes_PersonasContactoDataTable)
+        isSimplifiedEntry = AltaSimplificada
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        CustomerRow = dr
+    End Sub
+
+    Protected Overrides Sub ValidarCampoCabecera(ByRef dc As DataColumn, ByRef dr As DataRow, ByRef ValorPropuesto As Object, ByRef cadError As String)
+        ValidateCustomerColumn(dc, dr, ValorPropuesto, cadError)
+        ValidateShippingAndHolidayDates(dc, dr, ValorPropuesto, cadError)
+    End Sub
+
+    Protected Overrides Sub DespuesLeerDisco()
+        If Not HayDatos() Then Return
+        previousEntryCard1 = CustomerRow.Ficha_Entrada1
+        previousEntryCard2 = CustomerRow.Ficha_Entrada2
+        previousEntryCard3 = CustomerRow.Ficha_Entrada3
+        previousEntryCard4 = CustomerRow.Ficha_Entrada4
+        previousEntryCard5 = CustomerRow.Ficha_Entrada5
+    End Sub
+
     ''' <summary>
     ''' Each check reads the value from CustomerRow rather than from the value argument.
     ''' Column-named checks report through errorMessage, while the grouped PuedoValidar checks

@@ -161,10 +161,10 @@ Partial Public Class DeliveryNoteInvoicer2
 
                 If vVentaClientes.LeerConBloqueo(False, vCli(i)) Then 'Metodo para bloqueo de cliente porque se va a facturar y cambia de saldo
 
-                    Una_Fra_Por_Delegacion = vVentaClientes.DatosCliente.UnaFra_Por_Delegacion
-                    Una_Fra_Por_Albaran = vVentaClientes.DatosCliente.Una_Fra_Por_Albaran
-                    Minimo_A_Facturar = vVentaClientes.DatosCliente.Minimo_A_Facturar
-                    vNumCopias = vVentaClientes.DatosCliente.Num_Copias_Fra
+                    Una_Fra_Por_Delegacion = vVentaClientes.CustomerRow.UnaFra_Por_Delegacion
+                    Una_Fra_Por_Albaran = vVentaClientes.CustomerRow.Una_Fra_Por_Albaran
+                    Minimo_A_Facturar = vVentaClientes.CustomerRow.Minimo_A_Facturar
+                    vNumCopias = vVentaClientes.CustomerRow.Num_Copias_Fra
 
                     ' Si esta activada la opción en calendario entrega no se factura
                     If CustomerMaintenance.ExcluirPorCalendarioEntrega(vCli(i), FechaFrasActu, 3) Then

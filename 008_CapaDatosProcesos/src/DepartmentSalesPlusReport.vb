@@ -259,10 +259,10 @@ Partial Class SalesReports
             Dim ParamNif As String
             ' If the company cannot be read, the four header parameters are set to empty text.
             If ClaseEmpresa.Leer(NumEmpresa) Then
-                ParamNombreEmpresa = ClaseEmpresa.Datos.Informes_Nombre_Empresa
-                ParamDireccion = ClaseEmpresa.Datos.Informes_Direccion
-                ParamPoblacion = ClaseEmpresa.Datos.Informes_Poblacion
-                ParamNif = ClaseEmpresa.Datos.Informes_Nif
+                ParamNombreEmpresa = ClaseEmpresa.DatosTerminal.Informes_Nombre_Empresa
+                ParamDireccion = ClaseEmpresa.DatosTerminal.Informes_Direccion
+                ParamPoblacion = ClaseEmpresa.DatosTerminal.Informes_Poblacion
+                ParamNif = ClaseEmpresa.DatosTerminal.Informes_Nif
             Else
                 ParamNombreEmpresa = ""
                 ParamDireccion = ""

@@ -3,6 +3,22 @@ Imports CapaUtil
 Partial Public Class EmployeeMaintenance
     Inherits CapaUtil.zMantenimiento
 
+    Public EmployeeRow As CapaDatos.DsCamareros.CamarerosRow
+
+    ''' <summary>
+    ''' Line tables: 1 report access, 2 presence-control extras. Each flag links its table.
+    ''' </summary>
+    Public Sub New(ByVal ConAccesoInformes As Boolean, ByVal ConExtrasControlPresencia As Boolean)
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsCamareros.CamarerosDataTable)
+        If ConAccesoInformes Then EnlaceLineas(1, New CapaDatos.DsCamareros.Camareros_AccesoInformesDataTable)
+        If ConExtrasControlPresencia Then EnlaceLineas(2, New CapaDatos.DsCamareros.Camareros_ExtrasControlPresenciaDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        EmployeeRow = dr
+    End Sub
+
 #Region "Métodos Overrides"
 
     ''' <summary>

@@ -32,9 +32,9 @@ Partial Public Class NativeInvoiceDocument
         RegistroFactura.Codigo_Cliente = CodigoCliente
         RegistroFactura.Forma_Pago = CodigoFormaPago
 
-        RegistroFactura.Inicio_Cta_IBAN = oCfgCli.Datos.Inicio_Cta_IBAN
-        RegistroFactura.Cuenta_Corriente = oCfgCli.Datos.Cuenta_Corriente
-        RegistroFactura.Tipo_Remesa = oCfgCli.Datos.Tipo_Remesa
+        RegistroFactura.Inicio_Cta_IBAN = oCfgCli.CustomerRow.Inicio_Cta_IBAN
+        RegistroFactura.Cuenta_Corriente = oCfgCli.CustomerRow.Cuenta_Corriente
+        RegistroFactura.Tipo_Remesa = oCfgCli.CustomerRow.Tipo_Remesa
 
         ' Every rectified-invoice field is written in both branches, so none keeps a value from an
         ' earlier fill of RegistroFactura.
@@ -61,7 +61,7 @@ Partial Public Class NativeInvoiceDocument
         ' The branch shipping address is used only when a branch code above zero is given and the
         ' customer flag asks for it; otherwise the customer's own shipping data is copied.
         If CodigoDelegacionCliente > 0 Then
-            If oCfgCli.Datos.UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion Then
+            If oCfgCli.CustomerRow.UsarDirecEnviodelegacion_CuandoSeFactura_PorDelegacion Then
                 Dim dr As CapaDatos.DsClientes.Clientes_DelegacionesRow
                 dr = oCfgCli.ObtenerDelegacion(CodigoDelegacionCliente)
                 RegistroFactura.Direccion1_Envio = dr.Direccion1
@@ -76,47 +76,47 @@ Partial Public Class NativeInvoiceDocument
                 RegistroFactura.TelefonoMovil_Envio = ""
                 RegistroFactura.Fax_Envio = dr.Fax
             Else
-                RegistroFactura.Direccion1_Envio = oCfgCli.Datos.Direccion1_Envio
-                RegistroFactura.Direccion2_Envio = oCfgCli.Datos.Direccion2_Envio
-                RegistroFactura.CP_Envio = oCfgCli.Datos.Codigo_Postal_Envio
-                RegistroFactura.Poblacion_Envio = oCfgCli.Datos.Poblacion_Envio
-                RegistroFactura.Provincia_Envio = oCfgCli.Datos.Provincia_Envio
-                RegistroFactura.EMail_Envio = oCfgCli.Datos.EMail_Envio
-                RegistroFactura.Telefono1_Envio = oCfgCli.Datos.Telefono1_Envio
-                RegistroFactura.Telefono2_Envio = oCfgCli.Datos.Telefono2_Envio
+                RegistroFactura.Direccion1_Envio = oCfgCli.CustomerRow.Direccion1_Envio
+                RegistroFactura.Direccion2_Envio = oCfgCli.CustomerRow.Direccion2_Envio
+                RegistroFactura.CP_Envio = oCfgCli.CustomerRow.Codigo_Postal_Envio
+                RegistroFactura.Poblacion_Envio = oCfgCli.CustomerRow.Poblacion_Envio
+                RegistroFactura.Provincia_Envio = oCfgCli.CustomerRow.Provincia_Envio
+                RegistroFactura.EMail_Envio = oCfgCli.CustomerRow.EMail_Envio
+                RegistroFactura.Telefono1_Envio = oCfgCli.CustomerRow.Telefono1_Envio
+                RegistroFactura.Telefono2_Envio = oCfgCli.CustomerRow.Telefono2_Envio
                 RegistroFactura.TelefonoMovil_Envio = ""
-                RegistroFactura.Fax_Envio = oCfgCli.Datos.Fax_Envio
+                RegistroFactura.Fax_Envio = oCfgCli.CustomerRow.Fax_Envio
             End If
         Else
-            RegistroFactura.Direccion1_Envio = oCfgCli.Datos.Direccion1_Envio
-            RegistroFactura.Direccion2_Envio = oCfgCli.Datos.Direccion2_Envio
-            RegistroFactura.CP_Envio = oCfgCli.Datos.Codigo_Postal_Envio
-            RegistroFactura.Poblacion_Envio = oCfgCli.Datos.Poblacion_Envio
-            RegistroFactura.Provincia_Envio = oCfgCli.Datos.Provincia_Envio
-            RegistroFactura.EMail_Envio = oCfgCli.Datos.EMail_Envio
-            RegistroFactura.Telefono1_Envio = oCfgCli.Datos.Telefono1_Envio
-            RegistroFactura.Telefono2_Envio = oCfgCli.Datos.Telefono2_Envio
+            RegistroFactura.Direccion1_Envio = oCfgCli.CustomerRow.Direccion1_Envio
+            RegistroFactura.Direccion2_Envio = oCfgCli.CustomerRow.Direccion2_Envio
+            RegistroFactura.CP_Envio = oCfgCli.CustomerRow.Codigo_Postal_Envio
+            RegistroFactura.Poblacion_Envio = oCfgCli.CustomerRow.Poblacion_Envio
+            RegistroFactura.Provincia_Envio = oCfgCli.CustomerRow.Provincia_Envio
+            RegistroFactura.EMail_Envio = oCfgCli.CustomerRow.EMail_Envio
+            RegistroFactura.Telefono1_Envio = oCfgCli.CustomerRow.Telefono1_Envio
+            RegistroFactura.Telefono2_Envio = oCfgCli.CustomerRow.Telefono2_Envio
 
             RegistroFactura.TelefonoMovil_Envio = ""
-            RegistroFactura.Fax_Envio = oCfgCli.Datos.Fax_Envio
+            RegistroFactura.Fax_Envio = oCfgCli.CustomerRow.Fax_Envio
         End If
 
-        RegistroFactura.Nombre_Fiscal = oCfgCli.Datos.Nombre_Fiscal
-        RegistroFactura.Nombre_Fiscal_Largo = oCfgCli.Datos.Nombre_Fiscal_Largo
-        RegistroFactura.Nombre_Comercial = oCfgCli.Datos.Nombre_Comercial
-        RegistroFactura.Direccion1_Cliente = oCfgCli.Datos.Direccion
-        RegistroFactura.Direccion2_Cliente = oCfgCli.Datos.Direccion2
-        RegistroFactura.CP_Cliente = oCfgCli.Datos.Codigo_Postal
-        RegistroFactura.Poblacion_Cliente = oCfgCli.Datos.Poblacion
-        RegistroFactura.Provincia_Cliente = oCfgCli.Datos.Provincia
-        RegistroFactura.Nif_Cliente = oCfgCli.Datos.Nif
-        RegistroFactura.TipoDocumento_Cliente = oCfgCli.Datos.TipoDocumento_Cliente
-        RegistroFactura.CodigoPaisResidencia_Cliente = oCfgCli.Datos.CodigoPaisResidencia_Cliente
-        RegistroFactura.Telefono1 = oCfgCli.Datos.Tel_Fijo
-        RegistroFactura.Telefono2 = oCfgCli.Datos.Telefono2
-        RegistroFactura.TelefonoMovil = oCfgCli.Datos.Tel_Movil
-        RegistroFactura.Fax = oCfgCli.Datos.Fax
-        RegistroFactura.E_Mail = oCfgCli.Datos.E_Mail
+        RegistroFactura.Nombre_Fiscal = oCfgCli.CustomerRow.Nombre_Fiscal
+        RegistroFactura.Nombre_Fiscal_Largo = oCfgCli.CustomerRow.Nombre_Fiscal_Largo
+        RegistroFactura.Nombre_Comercial = oCfgCli.CustomerRow.Nombre_Comercial
+        RegistroFactura.Direccion1_Cliente = oCfgCli.CustomerRow.Direccion
+        RegistroFactura.Direccion2_Cliente = oCfgCli.CustomerRow.Direccion2
+        RegistroFactura.CP_Cliente = oCfgCli.CustomerRow.Codigo_Postal
+        RegistroFactura.Poblacion_Cliente = oCfgCli.CustomerRow.Poblacion
+        RegistroFactura.Provincia_Cliente = oCfgCli.CustomerRow.Provincia
+        RegistroFactura.Nif_Cliente = oCfgCli.CustomerRow.Nif
+        RegistroFactura.TipoDocumento_Cliente = oCfgCli.CustomerRow.TipoDocumento_Cliente
+        RegistroFactura.CodigoPaisResidencia_Cliente = oCfgCli.CustomerRow.CodigoPaisResidencia_Cliente
+        RegistroFactura.Telefono1 = oCfgCli.CustomerRow.Tel_Fijo
+        RegistroFactura.Telefono2 = oCfgCli.CustomerRow.Telefono2
+        RegistroFactura.TelefonoMovil = oCfgCli.CustomerRow.Tel_Movil
+        RegistroFactura.Fax = oCfgCli.CustomerRow.Fax
+        RegistroFactura.E_Mail = oCfgCli.CustomerRow.E_Mail
 
         RegistroFactura.VendedorNIF = ""
         RegistroFactura.Fecha_Sistema = DateTime.Now
@@ -185,12 +185,12 @@ Partial Public Class NativeInvoiceDocument
 
 
         ' -- Calculamos el descuento
-        If oCfgCli.Datos.Descuento > 0 Then
-            RegistroFactura.Porcen_Dto = oCfgCli.Datos.Descuento
+        If oCfgCli.CustomerRow.Descuento > 0 Then
+            RegistroFactura.Porcen_Dto = oCfgCli.CustomerRow.Descuento
 
             ' The amount takes the sign of the base. Example: base 1000 at 10% gives 100, and base
             ' -200 at 10% gives -20.
-            Descuento = Sign(oCfgCli.Datos.Descuento) * (Abs(FPrecio(RegistroFactura.Total_Base_Antes_Dto * oCfgCli.Datos.Descuento / 100)))
+            Descuento = Sign(oCfgCli.CustomerRow.Descuento) * (Abs(FPrecio(RegistroFactura.Total_Base_Antes_Dto * oCfgCli.CustomerRow.Descuento / 100)))
             If RegistroFactura.Total_Base_Antes_Dto < 0 Then
                 RegistroFactura.Importe_Dto = FPrecio(Descuento * -1)
             Else
@@ -347,7 +347,7 @@ Partial Public Class NativeInvoiceDocument
         If Total.NumeroIvas <> 0 Then
 
             ' 1. Calculamos el total menos el descuento
-            If oCfgCli.Datos.Descuento > 0 Then Total.MultiplicarDinero((100 - oCfgCli.Datos.Descuento) / 100)
+            If oCfgCli.CustomerRow.Descuento > 0 Then Total.MultiplicarDinero((100 - oCfgCli.CustomerRow.Descuento) / 100)
 
             ' 2. ha habido un pronto pago?
             If Porcen_Dto_ProntoPago > 0 Then Total.MultiplicarDinero((100 - Porcen_Dto_ProntoPago) / 100)
@@ -366,25 +366,25 @@ Partial Public Class NativeInvoiceDocument
             RegistroFactura.Total_Punto_Verde = FPrecioParaTotal(TotalPuntoVerde)
 
             ' aquí se puede calcular la retención de facturas
-            If oCfgCli.Datos.Retencion Then
+            If oCfgCli.CustomerRow.Retencion Then
 
 
                 ' la retención fiscal se calcula con respecto a la base total
-                If oCfgCli.Datos.Porcen_Retencion > 0 Then
+                If oCfgCli.CustomerRow.Porcen_Retencion > 0 Then
                     ' Example: bases of 1000 at 15% give a fiscal retention of 150.
                     RegistroFactura.Base_Reten_Fiscal = RegistroFactura.Total_Bases
-                    RegistroFactura.Porcen_Reten_Fiscal = oCfgCli.Datos.Porcen_Retencion
+                    RegistroFactura.Porcen_Reten_Fiscal = oCfgCli.CustomerRow.Porcen_Retencion
                     Dim xT As Decimal = RegistroFactura.Base_Reten_Fiscal * RegistroFactura.Porcen_Reten_Fiscal
                     xT = xT / 100
                     RegistroFactura.Importe_Reten_Fiscal = FPrecio(xT)
                 End If
 
                 ' la retencion comercial se calcula sobre la base total + iva
-                If oCfgCli.Datos.Porcen_Retencion_Comercial > 0 Then
+                If oCfgCli.CustomerRow.Porcen_Retencion_Comercial > 0 Then
                     ' Example: an invoice total of 1210 at 1% gives 12.10. The amount to settle is
                     ' then 1210 - 150 - 12.10 = 1047.90.
                     RegistroFactura.Base_Reten_Comercial = RegistroFactura.Total_Factura
-                    RegistroFactura.Porcen_Reten_Comercial = oCfgCli.Datos.Porcen_Retencion_Comercial
+                    RegistroFactura.Porcen_Reten_Comercial = oCfgCli.CustomerRow.Porcen_Retencion_Comercial
                     Dim xT As Decimal = RegistroFactura.Base_Reten_Comercial * RegistroFactura.Porcen_Reten_Comercial
                     xT = xT / 100
                     RegistroFactura.Importe_Reten_Comercial = FPrecio(xT)
@@ -467,20 +467,20 @@ Partial Public Class NativeInvoiceDocument
 
                 ' TipoVto is "R" when there are no payment days, "U" when exactly one is set, and
                 ' "D" when both are set.
-                If CInt(Oficar.Datos.Dia_Pago1) = 0 AndAlso
-                    CInt(Oficar.Datos.Dia_Pago2) = 0 Then
+                If CInt(Oficar.CustomerRow.Dia_Pago1) = 0 AndAlso
+                    CInt(Oficar.CustomerRow.Dia_Pago2) = 0 Then
                     TipoVto = "R"
                 End If
-                If CInt(Oficar.Datos.Dia_Pago1) > 0 AndAlso
-                    CInt(Oficar.Datos.Dia_Pago2) = 0 Then
+                If CInt(Oficar.CustomerRow.Dia_Pago1) > 0 AndAlso
+                    CInt(Oficar.CustomerRow.Dia_Pago2) = 0 Then
                     TipoVto = "U"
                 End If
-                If CInt(Oficar.Datos.Dia_Pago1) = 0 AndAlso
-                    CInt(Oficar.Datos.Dia_Pago2) > 0 Then
+                If CInt(Oficar.CustomerRow.Dia_Pago1) = 0 AndAlso
+                    CInt(Oficar.CustomerRow.Dia_Pago2) > 0 Then
                     TipoVto = "U"
                 End If
-                If CInt(Oficar.Datos.Dia_Pago1) > 0 AndAlso
-                    CInt(Oficar.Datos.Dia_Pago2) > 0 Then
+                If CInt(Oficar.CustomerRow.Dia_Pago1) > 0 AndAlso
+                    CInt(Oficar.CustomerRow.Dia_Pago2) > 0 Then
                     TipoVto = "D"
                 End If
 
@@ -489,8 +489,8 @@ Partial Public Class NativeInvoiceDocument
                                       Dias_Entre_Vencimientos,
                                       TipoVto,
                                       _NumDecimalesImporteTotal,
-                                      Oficar.Datos.Dia_Pago1,
-                                      Oficar.Datos.Dia_Pago2)
+                                      Oficar.CustomerRow.Dia_Pago1,
+                                      Oficar.CustomerRow.Dia_Pago2)
 
                 ' Returning here leaves the earlier installment rows in place, because they are
                 ' deleted only further down.
@@ -510,43 +510,43 @@ Partial Public Class NativeInvoiceDocument
 
                 ' Periods are checked in order 1 to 4 and only the first match moves the date. A
                 ' moved date is not checked again against the other periods.
-                If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones1 AndAlso
-                    _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones1 Then
+                If _ListaVtos(zz).Fecha >= Oficar.CustomerRow.Fecha_Inicio_Vacaciones1 AndAlso
+                    _ListaVtos(zz).Fecha <= Oficar.CustomerRow.Fecha_Final_Vacaciones1 Then
                     ' A fixed date replaces the due date, and the day count is then added to
                     ' whichever date results. Example: 10 Aug in period 1, with a fixed date of 1
                     ' Sep and 5 days, becomes 6 Sep.
-                    If Oficar.Datos.Fecha_Vto_Vacaciones1 > zSQL.FechaMinima() Then
-                        _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones1
+                    If Oficar.CustomerRow.Fecha_Vto_Vacaciones1 > zSQL.FechaMinima() Then
+                        _ListaVtos(zz).Fecha = Oficar.CustomerRow.Fecha_Vto_Vacaciones1
                     End If
-                    If Oficar.Datos.Dias_Vto_Vacaciones1 > 0 Then
-                        _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.Datos.Dias_Vto_Vacaciones1)
+                    If Oficar.CustomerRow.Dias_Vto_Vacaciones1 > 0 Then
+                        _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.CustomerRow.Dias_Vto_Vacaciones1)
                     End If
                 Else
-                    If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones2 AndAlso
-                        _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones2 Then
-                        If Oficar.Datos.Fecha_Vto_Vacaciones2 > zSQL.FechaMinima() Then
-                            _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones2
+                    If _ListaVtos(zz).Fecha >= Oficar.CustomerRow.Fecha_Inicio_Vacaciones2 AndAlso
+                        _ListaVtos(zz).Fecha <= Oficar.CustomerRow.Fecha_Final_Vacaciones2 Then
+                        If Oficar.CustomerRow.Fecha_Vto_Vacaciones2 > zSQL.FechaMinima() Then
+                            _ListaVtos(zz).Fecha = Oficar.CustomerRow.Fecha_Vto_Vacaciones2
                         End If
-                        If Oficar.Datos.Dias_Vto_Vacaciones2 > 0 Then
-                            _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.Datos.Dias_Vto_Vacaciones2)
+                        If Oficar.CustomerRow.Dias_Vto_Vacaciones2 > 0 Then
+                            _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.CustomerRow.Dias_Vto_Vacaciones2)
                         End If
                     Else
-                        If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones3 AndAlso
-                            _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones3 Then
-                            If Oficar.Datos.Fecha_Vto_Vacaciones3 > zSQL.FechaMinima() Then
-                                _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones3
+                        If _ListaVtos(zz).Fecha >= Oficar.CustomerRow.Fecha_Inicio_Vacaciones3 AndAlso
+                            _ListaVtos(zz).Fecha <= Oficar.CustomerRow.Fecha_Final_Vacaciones3 Then
+                            If Oficar.CustomerRow.Fecha_Vto_Vacaciones3 > zSQL.FechaMinima() Then
+                                _ListaVtos(zz).Fecha = Oficar.CustomerRow.Fecha_Vto_Vacaciones3
                             End If
-                            If Oficar.Datos.Dias_Vto_Vacaciones3 > 0 Then
-                                _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.Datos.Dias_Vto_Vacaciones3)
+                            If Oficar.CustomerRow.Dias_Vto_Vacaciones3 > 0 Then
+                                _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.CustomerRow.Dias_Vto_Vacaciones3)
                             End If
                         Else
-                            If _ListaVtos(zz).Fecha >= Oficar.Datos.Fecha_Inicio_Vacaciones4 AndAlso
-                                _ListaVtos(zz).Fecha <= Oficar.Datos.Fecha_Final_Vacaciones4 Then
-                                If Oficar.Datos.Fecha_Vto_Vacaciones4 > zSQL.FechaMinima() Then
-                                    _ListaVtos(zz).Fecha = Oficar.Datos.Fecha_Vto_Vacaciones4
+                            If _ListaVtos(zz).Fecha >= Oficar.CustomerRow.Fecha_Inicio_Vacaciones4 AndAlso
+                                _ListaVtos(zz).Fecha <= Oficar.CustomerRow.Fecha_Final_Vacaciones4 Then
+                                If Oficar.CustomerRow.Fecha_Vto_Vacaciones4 > zSQL.FechaMinima() Then
+                                    _ListaVtos(zz).Fecha = Oficar.CustomerRow.Fecha_Vto_Vacaciones4
                                 End If
-                                If Oficar.Datos.Dias_Vto_Vacaciones4 > 0 Then
-                                    _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.Datos.Dias_Vto_Vacaciones4)
+                                If Oficar.CustomerRow.Dias_Vto_Vacaciones4 > 0 Then
+                                    _ListaVtos(zz).Fecha = _ListaVtos(zz).Fecha.AddDays(Oficar.CustomerRow.Dias_Vto_Vacaciones4)
                                 End If
                             End If
                         End If

@@ -1,6 +1,9 @@
 Partial Public Class OperatorCatalog
 	Inherits CapaUtil.zMantenimiento
 
+	' Mobile operators by code, built once by CargarOperadores.
+	Private Shared tablaOperadores As System.Data.DataTable
+
 	''' <summary>
 	''' Builds the shared operator table on the first call only. Later calls do nothing while
 	''' tablaOperadores is set, so a row added below appears only after tablaOperadores has been set

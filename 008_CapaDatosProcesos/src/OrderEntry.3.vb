@@ -300,11 +300,11 @@ Partial Public Class OrderEntry
                     If Cliente IsNot Nothing AndAlso Cliente.HayDatos() Then
                         If abono.guc.Total_Puntos <> 0 OrElse abono.guc.Total_Puntos_Regalo <> 0 Then
                             Dim errPuntos As String = ""
-                            If Not CustomerMaintenance.agju(Cliente.aghr.Codigo, abono.guc.Total_Puntos - abono.guc.Total_Puntos_Regalo, _sessionDate, abono.guc.Terminal, errPuntos) Then
+                            If Not CustomerMaintenance.agju(Cliente.CustomerRow.Codigo, abono.guc.Total_Puntos - abono.guc.Total_Puntos_Regalo, _sessionDate, abono.guc.Terminal, errPuntos) Then
                                 MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
                             End If
                         End If
-                        abono.guc.Puntos_Acumulados = CustomerMaintenance.agjs(Cliente.aghr.Codigo, String.Empty)
+                        abono.guc.Puntos_Acumulados = CustomerMaintenance.agjs(Cliente.CustomerRow.Codigo, String.Empty)
                     End If
                 End If
             End If

@@ -83,13 +83,13 @@ Partial Public Class SalesReports
 
                             RsCli = cb_Cb.Leer(ComCliente)
                             If RsCli Then
-                                W_DireClien(0) = CustomerMaintenance.DireccionAComponer(cb_Cb.Registro.Direccion, cb_Cb.Registro.Numero_SDO)
-                                W_DireClien(1) = cb_Cb.Registro.Codigo_Postal
-                                W_DireClien(2) = cb_Cb.Registro.Poblacion
-                                W_DireClien(3) = cb_Cb.Registro.Tel_Fijo
-                                W_DireClien(4) = cb_Cb.Registro.Tel_Movil
-                                W_DireClien(5) = cb_Cb.Registro.Numero_SDO
-                                NomCliente = cb_Cb.Registro.Nombre_Fiscal
+                                W_DireClien(0) = CustomerMaintenance.DireccionAComponer(cb_Cb.CustomerRow.Direccion, cb_Cb.CustomerRow.Numero_SDO)
+                                W_DireClien(1) = cb_Cb.CustomerRow.Codigo_Postal
+                                W_DireClien(2) = cb_Cb.CustomerRow.Poblacion
+                                W_DireClien(3) = cb_Cb.CustomerRow.Tel_Fijo
+                                W_DireClien(4) = cb_Cb.CustomerRow.Tel_Movil
+                                W_DireClien(5) = cb_Cb.CustomerRow.Numero_SDO
+                                NomCliente = cb_Cb.CustomerRow.Nombre_Fiscal
                             End If
                         End If
 
@@ -151,13 +151,13 @@ Partial Public Class SalesReports
 
                     RsCli = cb_Cb.Leer(ComCliente)
                     If RsCli Then
-                        W_DireClien(0) = CustomerMaintenance.DireccionAComponer(cb_Cb.Registro.Direccion, cb_Cb.Registro.Numero_SDO)
-                        W_DireClien(1) = cb_Cb.Registro.Codigo_Postal
-                        W_DireClien(2) = cb_Cb.Registro.Poblacion
-                        W_DireClien(3) = cb_Cb.Registro.Tel_Fijo
-                        W_DireClien(4) = cb_Cb.Registro.Tel_Movil
-                        W_DireClien(5) = cb_Cb.Registro.Numero_SDO
-                        NomCliente = cb_Cb.Registro.Nombre_Fiscal
+                        W_DireClien(0) = CustomerMaintenance.DireccionAComponer(cb_Cb.CustomerRow.Direccion, cb_Cb.CustomerRow.Numero_SDO)
+                        W_DireClien(1) = cb_Cb.CustomerRow.Codigo_Postal
+                        W_DireClien(2) = cb_Cb.CustomerRow.Poblacion
+                        W_DireClien(3) = cb_Cb.CustomerRow.Tel_Fijo
+                        W_DireClien(4) = cb_Cb.CustomerRow.Tel_Movil
+                        W_DireClien(5) = cb_Cb.CustomerRow.Numero_SDO
+                        NomCliente = cb_Cb.CustomerRow.Nombre_Fiscal
                     End If
                 End If
 
@@ -409,13 +409,13 @@ Partial Public Class SalesReports
 
                             RsCli = cb_Cb.Leer(ComCliente)
                             If RsCli Then
-                                W_DireClien(0) = CustomerMaintenance.DireccionAComponer(cb_Cb.Registro.Direccion, cb_Cb.Registro.Numero_SDO)
-                                W_DireClien(1) = cb_Cb.Registro.Numero_SDO
-                                W_DireClien(2) = cb_Cb.Registro.Codigo_Postal
-                                W_DireClien(3) = cb_Cb.Registro.Poblacion
-                                W_DireClien(4) = cb_Cb.Registro.Tel_Fijo
-                                W_DireClien(5) = cb_Cb.Registro.Tel_Movil
-                                NomCliente = cb_Cb.Registro.Nombre_Fiscal
+                                W_DireClien(0) = CustomerMaintenance.DireccionAComponer(cb_Cb.CustomerRow.Direccion, cb_Cb.CustomerRow.Numero_SDO)
+                                W_DireClien(1) = cb_Cb.CustomerRow.Numero_SDO
+                                W_DireClien(2) = cb_Cb.CustomerRow.Codigo_Postal
+                                W_DireClien(3) = cb_Cb.CustomerRow.Poblacion
+                                W_DireClien(4) = cb_Cb.CustomerRow.Tel_Fijo
+                                W_DireClien(5) = cb_Cb.CustomerRow.Tel_Movil
+                                NomCliente = cb_Cb.CustomerRow.Nombre_Fiscal
                             End If
                         End If
                         For WI As Integer = 0 To LiArt
@@ -500,13 +500,13 @@ Partial Public Class SalesReports
 
                     RsCli = cb_Cb.Leer(ComCliente)
                     If RsCli Then
-                        W_DireClien(0) = CustomerMaintenance.DireccionAComponer(cb_Cb.Registro.Direccion, cb_Cb.Registro.Numero_SDO)
-                        W_DireClien(1) = cb_Cb.Registro.Numero_SDO
-                        W_DireClien(2) = cb_Cb.Registro.Codigo_Postal
-                        W_DireClien(3) = cb_Cb.Registro.Poblacion
-                        W_DireClien(4) = cb_Cb.Registro.Tel_Fijo
-                        W_DireClien(5) = cb_Cb.Registro.Tel_Movil
-                        NomCliente = cb_Cb.Registro.Nombre_Fiscal
+                        W_DireClien(0) = CustomerMaintenance.DireccionAComponer(cb_Cb.CustomerRow.Direccion, cb_Cb.CustomerRow.Numero_SDO)
+                        W_DireClien(1) = cb_Cb.CustomerRow.Numero_SDO
+                        W_DireClien(2) = cb_Cb.CustomerRow.Codigo_Postal
+                        W_DireClien(3) = cb_Cb.CustomerRow.Poblacion
+                        W_DireClien(4) = cb_Cb.CustomerRow.Tel_Fijo
+                        W_DireClien(5) = cb_Cb.CustomerRow.Tel_Movil
+                        NomCliente = cb_Cb.CustomerRow.Nombre_Fiscal
                     End If
                 End If
                 For WI As Integer = 0 To LiArt

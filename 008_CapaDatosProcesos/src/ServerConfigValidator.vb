@@ -4,6 +4,50 @@ Imports CapaUtil
 Partial Public Class ServerConfigValidator
     Inherits zMantenimiento
 
+    Public ConfigWebLink As CapaDatos.DsConfigWebLink.Config_WebLinkRow
+    Public Servidor As CapaDatos.DsConfigWebService.Config_WebService_ServidoresRow
+    Public Usuario As CapaDatos.DsConfigWebService.Config_WebService_UsuariosRow
+    Public ComandoActual As CapaDatos.DsConfigWebService.Config_WebService_ComandosRow
+
+    ''' <summary>
+    ''' A terminal's web link settings, with its web service servers (1), their users (2) and the
+    ''' commands each user may call (3).
+    ''' </summary>
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsConfigWebLink.Config_WebLinkDataTable)
+        Dim Servidores As New CapaDatos.DsConfigWebService.Config_WebService_ServidoresDataTable
+        Dim Usuarios As New CapaDatos.DsConfigWebService.Config_WebService_UsuariosDataTable
+        Dim Comandos As New CapaDatos.DsConfigWebService.Config_WebService_ComandosDataTable
+        ' Lines are read by the header key, so the terminal leads each line key.
+        Servidores.PrimaryKey = {Servidores.TerminalColumn, Servidores.LineaServidorColumn}
+        Usuarios.PrimaryKey = {Usuarios.TerminalColumn, Usuarios.LineaServidorColumn, Usuarios.LineaUsuarioColumn}
+        Comandos.PrimaryKey = {Comandos.TerminalColumn, Comandos.LineaServidorColumn, Comandos.LineaUsuarioColumn, Comandos.LineaComandoColumn}
+        EnlaceLineas(1, Servidores)
+        EnlaceLineas(2, Usuarios)
+        EnlaceLineas(3, Comandos)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        ConfigWebLink = dr
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoLineas(ByVal nTabla As Integer, ByRef dr As DataRow)
+        If nTabla = 1 Then Servidor = dr
+        If nTabla = 2 Then Usuario = dr
+        If nTabla = 3 Then ComandoActual = dr
+    End Sub
+
+    ''' <summary>
+    ''' The server line a user belongs to, or Nothing when the user's server is not loaded.
+    ''' </summary>
+    Private Function ObtenerServidor(ByVal FilaUsuario As CapaDatos.DsConfigWebService.Config_WebService_UsuariosRow) As CapaDatos.DsConfigWebService.Config_WebService_ServidoresRow
+        For Each Fila As CapaDatos.DsConfigWebService.Config_WebService_ServidoresRow In Lin(1).Select(String.Format("LineaServidor = {0}", FilaUsuario.LineaServidor))
+            Return Fila
+        Next
+        Return Nothing
+    End Function
+
     Protected Overrides Sub ValidarCampoLineas(ByVal Tabla As Integer,
                                                ByRef Columna As DataColumn,
                                                ByRef Fila As DataRow,

@@ -3,6 +3,17 @@ Imports Traducs.Traducs
 Partial Public Class SettingsHeaderValidator
     Inherits CapaUtil.zMantenimiento
 
+    Public SystemSettings As CapaDatos.DsParamGenerales.ParamGeneralesRow
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsParamGenerales.ParamGeneralesDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        SystemSettings = dr
+    End Sub
+
     ''' <summary>
     ''' Checks the edited value of one header column. Each failing direct check overwrites msgError,
     ''' so when two of them fail for the same column the later message is the one kept.

@@ -36,7 +36,7 @@ Partial Public Class SettingsSeeder
             ' the read would never find the record created here.
             lcGeneral.Nuevo(1)
 
-            With lcGeneral.aiwe
+            With lcGeneral.SystemSettings
                 'Inicializar al crear un nuevo registro
                 .Tipo_Precio_Desglose_Almacen = 1
                 .Abc_Plus = False
@@ -288,18 +288,18 @@ Partial Public Class SettingsSeeder
             ' stops at the first test that is true. An ID that is already present is replaced only
             ' when pbNuevoIdSincronizacion is True. When none of the three tests holds, nothing is
             ' written back.
-            If lcGeneral.aiwe.Sincronizacion_IDBaseDatos Is Nothing OrElse lcGeneral.aiwe.Sincronizacion_IDBaseDatos.Length = 0 OrElse pbNuevoIdSincronizacion Then
+            If lcGeneral.SystemSettings.Sincronizacion_IDBaseDatos Is Nothing OrElse lcGeneral.SystemSettings.Sincronizacion_IDBaseDatos.Length = 0 OrElse pbNuevoIdSincronizacion Then
                 ' Keep this in the same form as the ID written when the record is created.
-                lcGeneral.aiwe.Sincronizacion_IDBaseDatos = Guid.NewGuid.ToString.ToUpper
+                lcGeneral.SystemSettings.Sincronizacion_IDBaseDatos = Guid.NewGuid.ToString.ToUpper
                 ' The description is rewritten together with the ID, so its timestamp marks when
                 ' the current ID was issued.
-                lcGeneral.aiwe.Sincronizacion_DescripcionBD = String.Format(Traduc(20759), Date.Now.ToString("yyyy/MM/dd HH:mm:ss"))
+                lcGeneral.SystemSettings.Sincronizacion_DescripcionBD = String.Format(Traduc(20759), Date.Now.ToString("yyyy/MM/dd HH:mm:ss"))
                 GrabarRegistro(lcGeneral, Traduc(10297))
             End If
         End If
 
         'Liberar el registro
-        lcGeneral.blhz()
+        lcGeneral.Desbloquear()
     End Sub
 
     ''' <summary>
@@ -316,7 +316,7 @@ Partial Public Class SettingsSeeder
         If Not lcEmpleados.HayDatos Then
             lcEmpleados.Nuevo(1)
             'Meter los registros iniciales
-            With lcEmpleados.ahwa
+            With lcEmpleados.EmployeeRow
                 .Nombre = Traduc(10311)
                 .Direccion = ""
                 .Codigo_Postal = ""
@@ -497,7 +497,7 @@ Partial Public Class SettingsSeeder
                 .Nexus_StaffReviewsURL = ""
             End With
             ' The new employee's name is passed with the save.
-            GrabarRegistro(lcEmpleados, lcEmpleados.ahwa.Nombre)
+            GrabarRegistro(lcEmpleados, lcEmpleados.EmployeeRow.Nombre)
         End If
     End Sub
 
@@ -535,12 +535,12 @@ Partial Public Class SettingsSeeder
                     End If
                 End If
             End If
-            lcTerminales.akbd = True
+            lcTerminales.DatosCliente = True
             ' The number is read again here instead of being kept from before the question, so
             ' after a successful reset this terminal is created as 1. If the reset was declined or
             ' failed, the terminal gets the configured number unchanged.
             lcTerminales.Nuevo(zClsAplicacion.TerminalPorDefecto)
-            With lcTerminales.akaw
+            With lcTerminales.DatosTerminal
 
                 ' The description embeds the same terminal number that is passed to Nuevo, so the
                 ' two always match.
@@ -768,7 +768,7 @@ Partial Public Class SettingsSeeder
             End With
 
             ' The terminal description built above is passed with the save.
-            GrabarRegistro(lcTerminales, lcTerminales.akaw.Descripcion)
+            GrabarRegistro(lcTerminales, lcTerminales.DatosTerminal.Descripcion)
         End If
     End Sub
 

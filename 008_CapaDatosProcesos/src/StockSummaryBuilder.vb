@@ -104,11 +104,11 @@ Partial Public Class StockSummaryBuilder
                 validadorTerminal.Leer(rowLinea.Terminal)
 
                 terminal_actual_leido = rowLinea.Terminal
-                almacen_por_defecto_terminal = validadorTerminal.Terminal.Almacen_Salida
+                almacen_por_defecto_terminal = validadorTerminal.DatosTerminal.Almacen_Salida
                 ' The external-order warehouse is used only if it is set, differs from the main
                 ' warehouse and exists. Otherwise external orders leave from the main warehouse.
-                If validadorTerminal.Terminal.Almacen_Salida_Comandas_Externas > 0 AndAlso validadorTerminal.Terminal.Almacen_Salida_Comandas_Externas <> validadorTerminal.Terminal.Almacen_Salida AndAlso WarehouseLookup.WarehouseExists(validadorTerminal.Terminal.Almacen_Salida_Comandas_Externas) Then
-                    almacen_comanda_externa = validadorTerminal.Terminal.Almacen_Salida_Comandas_Externas
+                If validadorTerminal.DatosTerminal.Almacen_Salida_Comandas_Externas > 0 AndAlso validadorTerminal.DatosTerminal.Almacen_Salida_Comandas_Externas <> validadorTerminal.DatosTerminal.Almacen_Salida AndAlso WarehouseLookup.WarehouseExists(validadorTerminal.DatosTerminal.Almacen_Salida_Comandas_Externas) Then
+                    almacen_comanda_externa = validadorTerminal.DatosTerminal.Almacen_Salida_Comandas_Externas
                 Else
 
                     almacen_comanda_externa = almacen_por_defecto_terminal
@@ -439,14 +439,14 @@ Partial Public Class StockSummaryBuilder
                     terminal_actual_leido = rowLote.Terminal
                 End If
 
-                rowLote.Almacen = validadorTerminal.Terminal.Almacen_Salida
+                rowLote.Almacen = validadorTerminal.DatosTerminal.Almacen_Salida
 
                 ' Only the first matching line is checked. If it came from an external order and
                 ' the terminal has an external-order warehouse above 0, the lot leaves from that
                 ' warehouse.
                 For Each rowLinea In dsResumen.ResumenVentas_Lineas.Select(String.Format("Fecha = {0} AND Terminal = {1} AND Cod_Articulo = {2} AND Linea = {3}", CapaUtil.zSQL.FechaMem(rowLote.Fecha), rowLote.Terminal, rowLote.Cod_Articulo, rowLote.Linea))
-                    If rowLinea.Weblink AndAlso validadorTerminal.Terminal.Almacen_Salida_Comandas_Externas > 0 Then
-                        rowLote.Almacen = validadorTerminal.Terminal.Almacen_Salida_Comandas_Externas
+                    If rowLinea.Weblink AndAlso validadorTerminal.DatosTerminal.Almacen_Salida_Comandas_Externas > 0 Then
+                        rowLote.Almacen = validadorTerminal.DatosTerminal.Almacen_Salida_Comandas_Externas
                     End If
                     Exit For
                 Next

@@ -57,7 +57,7 @@ Partial Public Class SyleNexPublisher
         If Not _serverConfig.Leer(New Object() {_terminalId}) OrElse Not _serverConfig.HayDatos() Then
             Return String.Format("Falta configurar los servicios web del terminal: ({0} - {1})", _terminalId, TerminalMaintenanceValidator.akeb(CDec(_terminalId)))
         End If
-        Dim messageServerIp As String = _serverConfig.vdm.IP_ServidorMensajes
+        Dim messageServerIp As String = _serverConfig.ConfigWebLink.IP_ServidorMensajes
 
         Dim _tempImageDirectory As New IO.DirectoryInfo(CapaUtil.zClsAplicacion.Rutas.TempPublicacionImagenesCAF)
         Dim _callWaiterEnabled As Boolean = _profileLoader.vcb.LlamarAlCamarero
@@ -172,7 +172,7 @@ Partial Public Class SyleNexPublisher
                 .TipoAplicacion = _appType,
                 .Idiomas = _languages,
                 .ModoTestActivado = _testMode,
-                .MostrarBotonLlamarAlCamarero = _callWaiterEnabled AndAlso Not String.IsNullOrEmpty(_serverConfig.vdm.IP_ServidorMensajes),
+                .MostrarBotonLlamarAlCamarero = _callWaiterEnabled AndAlso Not String.IsNullOrEmpty(_serverConfig.ConfigWebLink.IP_ServidorMensajes),
                 .DatosConfiguracionComanda = New DatosConfiguracionComanda_VB() With {
                     .OrderEndType = _orderEndType,
                     .PermitirPedirPagarPorSeparado = _allowSeparateBilling,

@@ -3,6 +3,56 @@ Imports CapaUtil
 Partial Public Class TerminalMaintenanceValidator
     Inherits zMantenimiento
 
+    Public DatosTerminal As CapaDatos.DsTerminales.TerminalesRow
+    Public Turnos As CapaDatos.DsTerminales.TerminalesTipoPrecioRow
+    Public TurnosDifProd As CapaDatos.DsTerminales.Terminales_HoraFelizRow
+    Public ImpresorasTerminal As CapaDatos.DsTerminales.Terminales_Impresoras_AuxiliaresRow
+    Public Camareros As CapaDatos.DsTerminales.TerminalesEmpleadosRow
+    Public SeriesTerminalTpv As CapaDatos.DsTerminales.TerminalesSeriesRow
+    Public MarcajeTemporal As CapaDatos.DsTerminales.TerminalesBloqueosAperturaCajaRow
+
+    ' The terminal screen loads these column groups only for the modules the user may access.
+    Public ResultsetCargadoSegunAcceso As Boolean
+    Public ResultsetCargadoSegunAcceso_Modulo_Avisos_Entrada As Boolean
+    Public ResultsetCargadoSegunAcceso_Modulo_Bonos As Boolean
+    ' Set when the terminal is created or edited as the client installation's own data.
+    Public DatosCliente As Boolean
+    ' ImpAux_TipoRecepcionAvisosMonitor as it was read from disk.
+    Public ImpAux_TipoRecepcionAvisosMonitorAlAguardar As Decimal
+
+    ''' <summary>
+    ''' Line tables: 1 price types by shift, 2 happy hour, 3 auxiliary printers, 4 employees,
+    ''' 5 series (always linked) and 6 cash-opening blocks. Each flag links its table.
+    ''' </summary>
+    Public Sub New(ByVal ConTiposPrecio As Boolean, ByVal ConHoraFeliz As Boolean, ByVal ConImpresorasAuxiliares As Boolean,
+                   ByVal ConEmpleados As Boolean, ByVal ConBloqueosApertura As Boolean)
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsTerminales.TerminalesDataTable)
+        If ConTiposPrecio Then EnlaceLineas(1, New CapaDatos.DsTerminales.TerminalesTipoPrecioDataTable)
+        If ConHoraFeliz Then EnlaceLineas(2, New CapaDatos.DsTerminales.Terminales_HoraFelizDataTable)
+        If ConImpresorasAuxiliares Then EnlaceLineas(3, New CapaDatos.DsTerminales.Terminales_Impresoras_AuxiliaresDataTable)
+        If ConEmpleados Then EnlaceLineas(4, New CapaDatos.DsTerminales.TerminalesEmpleadosDataTable)
+        EnlaceLineas(5, New CapaDatos.DsTerminales.TerminalesSeriesDataTable)
+        If ConBloqueosApertura Then EnlaceLineas(6, New CapaDatos.DsTerminales.TerminalesBloqueosAperturaCajaDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        DatosTerminal = dr
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoLineas(ByVal nTabla As Integer, ByRef dr As DataRow)
+        If nTabla = 1 Then Turnos = dr
+        If nTabla = 2 Then TurnosDifProd = dr
+        If nTabla = 3 Then ImpresorasTerminal = dr
+        If nTabla = 4 Then Camareros = dr
+        If nTabla = 5 Then SeriesTerminalTpv = dr
+        If nTabla = 6 Then MarcajeTemporal = dr
+    End Sub
+
+    Protected Overrides Sub DespuesLeerDisco()
+        If HayDatos() Then ImpAux_TipoRecepcionAvisosMonitorAlAguardar = DatosTerminal.ImpAux_TipoRecepcionAvisosMonitor
+    End Sub
+
 
     ''' <summary>
     ''' Validates one header column of the terminal row. The checks are independent Ifs, not ElseIf,
@@ -368,7 +418,7 @@ Partial Public Class TerminalMaintenanceValidator
                 ' different messages.
                 If Not mEmpleado.Leer(Camareros.Empleado) Then
                     MsgError = Traducs.Traducs.Traduc(8560)      '8560 Campo no Informado!
-                ElseIf Not mEmpleado.DatosEmpleado.Empleado_Vendedor Then
+                ElseIf Not mEmpleado.EmployeeRow.Empleado_Vendedor Then
                     MsgError = Traducs.Traducs.Traduc(9010)      '9010 Empleado no existente
                 End If
             End If

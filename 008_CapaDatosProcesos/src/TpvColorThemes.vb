@@ -10,6 +10,18 @@ Imports CapaUtil.zMantenimiento
 Public Class TpvColorThemes
     Inherits CapaUtil.zMantenimiento
 
+    Public ScreenTheme As ColoresTpvRow
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New ColoresTpvDataTable)
+        EnlaceLineas(1, New ColoresTpv_LineasDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        ScreenTheme = dr
+    End Sub
+
     ''' <summary>
     ''' Applies the scheme for the code passed in. It writes every ScreenTheme field the scheme
     ''' covers and appends three rows to Lin(1) whose Codigo is that code, one for each Tecla value

@@ -6,6 +6,23 @@ Imports CapaUtil
 Public Class ScaleHeaderValidator
     Inherits zMantenimiento
 
+    Public ScaleConfig As CapaDatos.DsConfigBalanzas.Config_BalanzasRow
+
+    ' Layouts of the scale sales file (Fichero_Tipo_Balanza) that BalanceImporter reads.
+    Public Enum TipoFicheroBalanza
+        Scale = 1
+        Scale2 = 2
+    End Enum
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsConfigBalanzas.Config_BalanzasDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        ScaleConfig = dr
+    End Sub
+
     ''' <summary>
     ''' Every header check runs on each call, and each check body runs only when PuedoValidar
     ''' returns True for the given row, column, message and column names. Nothing stops at the first
@@ -180,6 +197,17 @@ Public Class ScaleHeaderValidator
 End Class
 Partial Public Class GroupHeaderValidator
     Inherits zMantenimiento
+
+    Public GroupConfig As CapaDatos.DsConfigGalvonia.Config_GalvoniaRow
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsConfigGalvonia.Config_GalvoniaDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        GroupConfig = dr
+    End Sub
 
     ''' <summary>
     ''' The same pattern applies to dining groups. G1, G2 and G3 each have an active flag, ticket

@@ -150,7 +150,7 @@ Partial Public Class DeliveryNoteInvoicer
 
             ' Customers with Emitir_Fra_Por_Empleado get one invoice per sub-customer instead of
             ' one invoice for all their notes.
-            If cliente.aghr.Emitir_Fra_Por_Empleado Then bInsert = True
+            If cliente.CustomerRow.Emitir_Fra_Por_Empleado Then bInsert = True
 
             'Añadimos los emails en una colección para mandar facturas a los que se les 
             'indique en el cliente
@@ -158,11 +158,11 @@ Partial Public Class DeliveryNoteInvoicer
                 ' Addresses are collected only when NoEnviar_Documentacion_Email is set and E_Mail
                 ' is not empty. A customer already in the dictionary is not parsed again, and one
                 ' whose text yields no addresses is left out.
-                If cliente.aghr.NoEnviar_Documentacion_Email AndAlso Not String.IsNullOrEmpty(cliente.aghr.E_Mail) Then
-                    If Not estruct._mailsByCustomer.ContainsKey(cliente.aghr.Codigo) Then
+                If cliente.CustomerRow.NoEnviar_Documentacion_Email AndAlso Not String.IsNullOrEmpty(cliente.CustomerRow.E_Mail) Then
+                    If Not estruct._mailsByCustomer.ContainsKey(cliente.CustomerRow.Codigo) Then
                         Dim mailAdds As New Mail.MailAddressCollection
-                        mailAdds = MailAddressParser.bllx(cliente.aghr.E_Mail)
-                        If mailAdds.Count > 0 Then estruct._mailsByCustomer.Add(cliente.aghr.Codigo, mailAdds)
+                        mailAdds = MailAddressParser.bllx(cliente.CustomerRow.E_Mail)
+                        If mailAdds.Count > 0 Then estruct._mailsByCustomer.Add(cliente.CustomerRow.Codigo, mailAdds)
                     End If
                 End If
             End If
@@ -307,7 +307,7 @@ Partial Public Class DeliveryNoteInvoicer
                 End If
 
                 Dim Error_Puntos As String = ""
-                docActu.guc.Puntos_Acumulados = aigx(cliente.aghr.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, Error_Puntos)
+                docActu.guc.Puntos_Acumulados = aigx(cliente.CustomerRow.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, Error_Puntos)
                 If Error_Puntos <> "" Then errores = errores & Error_Puntos
 
                 CustomerMaintenance.agna(docActu.guc.Codigo_Cliente, "")
@@ -428,7 +428,7 @@ Partial Public Class DeliveryNoteInvoicer
                     End If
 
                     Dim errorPtos As String = ""
-                    docActu.guc.Puntos_Acumulados = aigx(cliente.aghr.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, errorPtos)
+                    docActu.guc.Puntos_Acumulados = aigx(cliente.CustomerRow.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, errorPtos)
                     If errorPtos <> "" Then errores = errores & errorPtos
 
                     If estruct._printAfterSave Then

@@ -15,6 +15,14 @@ Partial Public Class DsTerminales
 
     Private tableTerminales_Impresoras_Auxiliares As Terminales_Impresoras_AuxiliaresDataTable
 
+    Private tableTerminalesTipoPrecio As TerminalesTipoPrecioDataTable
+
+    Private tableTerminalesEmpleados As TerminalesEmpleadosDataTable
+
+    Private tableTerminalesBloqueosAperturaCaja As TerminalesBloqueosAperturaCajaDataTable
+
+    Private tableTerminales_ExtraParams As Terminales_ExtraParamsDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -52,6 +60,34 @@ Partial Public Class DsTerminales
     Public ReadOnly Property Terminales_Impresoras_Auxiliares() As Terminales_Impresoras_AuxiliaresDataTable
         Get
             Return Me.tableTerminales_Impresoras_Auxiliares
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property TerminalesTipoPrecio() As TerminalesTipoPrecioDataTable
+        Get
+            Return Me.tableTerminalesTipoPrecio
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property TerminalesEmpleados() As TerminalesEmpleadosDataTable
+        Get
+            Return Me.tableTerminalesEmpleados
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property TerminalesBloqueosAperturaCaja() As TerminalesBloqueosAperturaCajaDataTable
+        Get
+            Return Me.tableTerminalesBloqueosAperturaCaja
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Terminales_ExtraParams() As Terminales_ExtraParamsDataTable
+        Get
+            Return Me.tableTerminales_ExtraParams
         End Get
     End Property
 
@@ -118,6 +154,30 @@ Partial Public Class DsTerminales
                 Me.tableTerminales_Impresoras_Auxiliares.InitVars
             End If
         End If
+        Me.tableTerminalesTipoPrecio = CType(MyBase.Tables("TerminalesTipoPrecio"),TerminalesTipoPrecioDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTerminalesTipoPrecio) Is Nothing) Then
+                Me.tableTerminalesTipoPrecio.InitVars
+            End If
+        End If
+        Me.tableTerminalesEmpleados = CType(MyBase.Tables("TerminalesEmpleados"),TerminalesEmpleadosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTerminalesEmpleados) Is Nothing) Then
+                Me.tableTerminalesEmpleados.InitVars
+            End If
+        End If
+        Me.tableTerminalesBloqueosAperturaCaja = CType(MyBase.Tables("TerminalesBloqueosAperturaCaja"),TerminalesBloqueosAperturaCajaDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTerminalesBloqueosAperturaCaja) Is Nothing) Then
+                Me.tableTerminalesBloqueosAperturaCaja.InitVars
+            End If
+        End If
+        Me.tableTerminales_ExtraParams = CType(MyBase.Tables("Terminales_ExtraParams"),Terminales_ExtraParamsDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTerminales_ExtraParams) Is Nothing) Then
+                Me.tableTerminales_ExtraParams.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -134,6 +194,14 @@ Partial Public Class DsTerminales
         MyBase.Tables.Add(Me.tableTerminales_HoraFeliz)
         Me.tableTerminales_Impresoras_Auxiliares = New Terminales_Impresoras_AuxiliaresDataTable()
         MyBase.Tables.Add(Me.tableTerminales_Impresoras_Auxiliares)
+        Me.tableTerminalesTipoPrecio = New TerminalesTipoPrecioDataTable()
+        MyBase.Tables.Add(Me.tableTerminalesTipoPrecio)
+        Me.tableTerminalesEmpleados = New TerminalesEmpleadosDataTable()
+        MyBase.Tables.Add(Me.tableTerminalesEmpleados)
+        Me.tableTerminalesBloqueosAperturaCaja = New TerminalesBloqueosAperturaCajaDataTable()
+        MyBase.Tables.Add(Me.tableTerminalesBloqueosAperturaCaja)
+        Me.tableTerminales_ExtraParams = New Terminales_ExtraParamsDataTable()
+        MyBase.Tables.Add(Me.tableTerminales_ExtraParams)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -149,6 +217,14 @@ Partial Public Class DsTerminales
     Public Delegate Sub Terminales_HoraFelizRowChangeEventHandler(ByVal sender As Object, ByVal e As Terminales_HoraFelizRowChangeEvent)
 
     Public Delegate Sub Terminales_Impresoras_AuxiliaresRowChangeEventHandler(ByVal sender As Object, ByVal e As Terminales_Impresoras_AuxiliaresRowChangeEvent)
+
+    Public Delegate Sub TerminalesTipoPrecioRowChangeEventHandler(ByVal sender As Object, ByVal e As TerminalesTipoPrecioRowChangeEvent)
+
+    Public Delegate Sub TerminalesEmpleadosRowChangeEventHandler(ByVal sender As Object, ByVal e As TerminalesEmpleadosRowChangeEvent)
+
+    Public Delegate Sub TerminalesBloqueosAperturaCajaRowChangeEventHandler(ByVal sender As Object, ByVal e As TerminalesBloqueosAperturaCajaRowChangeEvent)
+
+    Public Delegate Sub Terminales_ExtraParamsRowChangeEventHandler(ByVal sender As Object, ByVal e As Terminales_ExtraParamsRowChangeEvent)
 
     Partial Public Class TerminalesDataTable
 
@@ -6168,6 +6244,1025 @@ Partial Public Class DsTerminales
             End Get
         End Property
     End Class
+    Partial Public Class TerminalesTipoPrecioDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TerminalesTipoPrecioRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnTurno As Global.System.Data.DataColumn
+
+        Private columnTipo_Precio As Global.System.Data.DataColumn
+
+        Private columnHora_Feliz As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "TerminalesTipoPrecio"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property TurnoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTurno
+            End Get
+        End Property
+
+        Public ReadOnly Property Tipo_PrecioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo_Precio
+            End Get
+        End Property
+
+        Public ReadOnly Property Hora_FelizColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnHora_Feliz
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TerminalesTipoPrecioRow
+            Get
+                Return CType(Me.Rows(index),TerminalesTipoPrecioRow)
+            End Get
+        End Property
+
+        Public Event TerminalesTipoPrecioRowChanging As TerminalesTipoPrecioRowChangeEventHandler
+
+        Public Event TerminalesTipoPrecioRowChanged As TerminalesTipoPrecioRowChangeEventHandler
+
+        Public Event TerminalesTipoPrecioRowDeleting As TerminalesTipoPrecioRowChangeEventHandler
+
+        Public Event TerminalesTipoPrecioRowDeleted As TerminalesTipoPrecioRowChangeEventHandler
+
+        Public Overloads Sub AddTerminalesTipoPrecioRow(ByVal row As TerminalesTipoPrecioRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTerminalesTipoPrecioRow(ByVal Codigo As Decimal, ByVal Turno As Decimal, ByVal Tipo_Precio As Decimal, ByVal Hora_Feliz As Boolean) As TerminalesTipoPrecioRow
+            Dim rowTerminalesTipoPrecioRow As TerminalesTipoPrecioRow = CType(Me.NewRow,TerminalesTipoPrecioRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Turno, Tipo_Precio, Hora_Feliz}
+            rowTerminalesTipoPrecioRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTerminalesTipoPrecioRow)
+            Return rowTerminalesTipoPrecioRow
+        End Function
+
+        Public Function FindByCodigoTurno(ByVal Codigo As Decimal, ByVal Turno As Decimal) As TerminalesTipoPrecioRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Turno}),TerminalesTipoPrecioRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As TerminalesTipoPrecioDataTable = CType(MyBase.Clone,TerminalesTipoPrecioDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New TerminalesTipoPrecioDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnTurno = MyBase.Columns("Turno")
+            Me.columnTipo_Precio = MyBase.Columns("Tipo_Precio")
+            Me.columnHora_Feliz = MyBase.Columns("Hora_Feliz")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnTurno = New Global.System.Data.DataColumn("Turno", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTurno)
+            Me.columnTipo_Precio = New Global.System.Data.DataColumn("Tipo_Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo_Precio)
+            Me.columnHora_Feliz = New Global.System.Data.DataColumn("Hora_Feliz", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnHora_Feliz)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnTurno}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnTurno.AllowDBNull = false
+        End Sub
+
+        Public Function NewTerminalesTipoPrecioRow() As TerminalesTipoPrecioRow
+            Return CType(Me.NewRow,TerminalesTipoPrecioRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New TerminalesTipoPrecioRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TerminalesTipoPrecioRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent TerminalesTipoPrecioRowChanged(Me, New TerminalesTipoPrecioRowChangeEvent(CType(e.Row,TerminalesTipoPrecioRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent TerminalesTipoPrecioRowChanging(Me, New TerminalesTipoPrecioRowChangeEvent(CType(e.Row,TerminalesTipoPrecioRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent TerminalesTipoPrecioRowDeleted(Me, New TerminalesTipoPrecioRowChangeEvent(CType(e.Row,TerminalesTipoPrecioRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent TerminalesTipoPrecioRowDeleting(Me, New TerminalesTipoPrecioRowChangeEvent(CType(e.Row,TerminalesTipoPrecioRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTerminalesTipoPrecioRow(ByVal row As TerminalesTipoPrecioRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class TerminalesTipoPrecioRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableTerminalesTipoPrecio As TerminalesTipoPrecioDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTerminalesTipoPrecio = CType(Me.Table,TerminalesTipoPrecioDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesTipoPrecio.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'TerminalesTipoPrecio' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesTipoPrecio.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Turno() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesTipoPrecio.TurnoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Turno' in table 'TerminalesTipoPrecio' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesTipoPrecio.TurnoColumn) = value
+            End Set
+        End Property
+
+        Public Property Tipo_Precio() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesTipoPrecio.Tipo_PrecioColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo_Precio' in table 'TerminalesTipoPrecio' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesTipoPrecio.Tipo_PrecioColumn) = value
+            End Set
+        End Property
+
+        Public Property Hora_Feliz() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesTipoPrecio.Hora_FelizColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Hora_Feliz' in table 'TerminalesTipoPrecio' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesTipoPrecio.Hora_FelizColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTipo_PrecioNull() As Boolean
+            Return Me.IsNull(Me.tableTerminalesTipoPrecio.Tipo_PrecioColumn)
+        End Function
+
+        Public Sub SetTipo_PrecioNull()
+            Me(Me.tableTerminalesTipoPrecio.Tipo_PrecioColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsHora_FelizNull() As Boolean
+            Return Me.IsNull(Me.tableTerminalesTipoPrecio.Hora_FelizColumn)
+        End Function
+
+        Public Sub SetHora_FelizNull()
+            Me(Me.tableTerminalesTipoPrecio.Hora_FelizColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class TerminalesTipoPrecioRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As TerminalesTipoPrecioRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As TerminalesTipoPrecioRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As TerminalesTipoPrecioRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class TerminalesEmpleadosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TerminalesEmpleadosRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnEmpleado As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "TerminalesEmpleados"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property EmpleadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEmpleado
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TerminalesEmpleadosRow
+            Get
+                Return CType(Me.Rows(index),TerminalesEmpleadosRow)
+            End Get
+        End Property
+
+        Public Event TerminalesEmpleadosRowChanging As TerminalesEmpleadosRowChangeEventHandler
+
+        Public Event TerminalesEmpleadosRowChanged As TerminalesEmpleadosRowChangeEventHandler
+
+        Public Event TerminalesEmpleadosRowDeleting As TerminalesEmpleadosRowChangeEventHandler
+
+        Public Event TerminalesEmpleadosRowDeleted As TerminalesEmpleadosRowChangeEventHandler
+
+        Public Overloads Sub AddTerminalesEmpleadosRow(ByVal row As TerminalesEmpleadosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTerminalesEmpleadosRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Empleado As Decimal) As TerminalesEmpleadosRow
+            Dim rowTerminalesEmpleadosRow As TerminalesEmpleadosRow = CType(Me.NewRow,TerminalesEmpleadosRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Empleado}
+            rowTerminalesEmpleadosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTerminalesEmpleadosRow)
+            Return rowTerminalesEmpleadosRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As TerminalesEmpleadosRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),TerminalesEmpleadosRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As TerminalesEmpleadosDataTable = CType(MyBase.Clone,TerminalesEmpleadosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New TerminalesEmpleadosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnEmpleado = MyBase.Columns("Empleado")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnEmpleado = New Global.System.Data.DataColumn("Empleado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEmpleado)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewTerminalesEmpleadosRow() As TerminalesEmpleadosRow
+            Return CType(Me.NewRow,TerminalesEmpleadosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New TerminalesEmpleadosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TerminalesEmpleadosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent TerminalesEmpleadosRowChanged(Me, New TerminalesEmpleadosRowChangeEvent(CType(e.Row,TerminalesEmpleadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent TerminalesEmpleadosRowChanging(Me, New TerminalesEmpleadosRowChangeEvent(CType(e.Row,TerminalesEmpleadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent TerminalesEmpleadosRowDeleted(Me, New TerminalesEmpleadosRowChangeEvent(CType(e.Row,TerminalesEmpleadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent TerminalesEmpleadosRowDeleting(Me, New TerminalesEmpleadosRowChangeEvent(CType(e.Row,TerminalesEmpleadosRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTerminalesEmpleadosRow(ByVal row As TerminalesEmpleadosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class TerminalesEmpleadosRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableTerminalesEmpleados As TerminalesEmpleadosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTerminalesEmpleados = CType(Me.Table,TerminalesEmpleadosDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesEmpleados.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'TerminalesEmpleados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesEmpleados.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesEmpleados.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'TerminalesEmpleados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesEmpleados.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Empleado() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesEmpleados.EmpleadoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Empleado' in table 'TerminalesEmpleados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesEmpleados.EmpleadoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsEmpleadoNull() As Boolean
+            Return Me.IsNull(Me.tableTerminalesEmpleados.EmpleadoColumn)
+        End Function
+
+        Public Sub SetEmpleadoNull()
+            Me(Me.tableTerminalesEmpleados.EmpleadoColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class TerminalesEmpleadosRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As TerminalesEmpleadosRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As TerminalesEmpleadosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As TerminalesEmpleadosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class TerminalesBloqueosAperturaCajaDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TerminalesBloqueosAperturaCajaRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnFecha_Inicial As Global.System.Data.DataColumn
+
+        Private columnFecha_Final As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "TerminalesBloqueosAperturaCaja"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_InicialColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Inicial
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_FinalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Final
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TerminalesBloqueosAperturaCajaRow
+            Get
+                Return CType(Me.Rows(index),TerminalesBloqueosAperturaCajaRow)
+            End Get
+        End Property
+
+        Public Event TerminalesBloqueosAperturaCajaRowChanging As TerminalesBloqueosAperturaCajaRowChangeEventHandler
+
+        Public Event TerminalesBloqueosAperturaCajaRowChanged As TerminalesBloqueosAperturaCajaRowChangeEventHandler
+
+        Public Event TerminalesBloqueosAperturaCajaRowDeleting As TerminalesBloqueosAperturaCajaRowChangeEventHandler
+
+        Public Event TerminalesBloqueosAperturaCajaRowDeleted As TerminalesBloqueosAperturaCajaRowChangeEventHandler
+
+        Public Overloads Sub AddTerminalesBloqueosAperturaCajaRow(ByVal row As TerminalesBloqueosAperturaCajaRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTerminalesBloqueosAperturaCajaRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Fecha_Inicial As Date, ByVal Fecha_Final As Date) As TerminalesBloqueosAperturaCajaRow
+            Dim rowTerminalesBloqueosAperturaCajaRow As TerminalesBloqueosAperturaCajaRow = CType(Me.NewRow,TerminalesBloqueosAperturaCajaRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Fecha_Inicial, Fecha_Final}
+            rowTerminalesBloqueosAperturaCajaRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTerminalesBloqueosAperturaCajaRow)
+            Return rowTerminalesBloqueosAperturaCajaRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As TerminalesBloqueosAperturaCajaRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),TerminalesBloqueosAperturaCajaRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As TerminalesBloqueosAperturaCajaDataTable = CType(MyBase.Clone,TerminalesBloqueosAperturaCajaDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New TerminalesBloqueosAperturaCajaDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnFecha_Inicial = MyBase.Columns("Fecha_Inicial")
+            Me.columnFecha_Final = MyBase.Columns("Fecha_Final")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnFecha_Inicial = New Global.System.Data.DataColumn("Fecha_Inicial", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Inicial)
+            Me.columnFecha_Final = New Global.System.Data.DataColumn("Fecha_Final", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Final)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewTerminalesBloqueosAperturaCajaRow() As TerminalesBloqueosAperturaCajaRow
+            Return CType(Me.NewRow,TerminalesBloqueosAperturaCajaRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New TerminalesBloqueosAperturaCajaRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TerminalesBloqueosAperturaCajaRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent TerminalesBloqueosAperturaCajaRowChanged(Me, New TerminalesBloqueosAperturaCajaRowChangeEvent(CType(e.Row,TerminalesBloqueosAperturaCajaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent TerminalesBloqueosAperturaCajaRowChanging(Me, New TerminalesBloqueosAperturaCajaRowChangeEvent(CType(e.Row,TerminalesBloqueosAperturaCajaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent TerminalesBloqueosAperturaCajaRowDeleted(Me, New TerminalesBloqueosAperturaCajaRowChangeEvent(CType(e.Row,TerminalesBloqueosAperturaCajaRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent TerminalesBloqueosAperturaCajaRowDeleting(Me, New TerminalesBloqueosAperturaCajaRowChangeEvent(CType(e.Row,TerminalesBloqueosAperturaCajaRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTerminalesBloqueosAperturaCajaRow(ByVal row As TerminalesBloqueosAperturaCajaRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class TerminalesBloqueosAperturaCajaRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableTerminalesBloqueosAperturaCaja As TerminalesBloqueosAperturaCajaDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTerminalesBloqueosAperturaCaja = CType(Me.Table,TerminalesBloqueosAperturaCajaDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesBloqueosAperturaCaja.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'TerminalesBloqueosAperturaCaja' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesBloqueosAperturaCaja.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesBloqueosAperturaCaja.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'TerminalesBloqueosAperturaCaja' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesBloqueosAperturaCaja.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha_Inicial() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesBloqueosAperturaCaja.Fecha_InicialColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Inicial' in table 'TerminalesBloqueosAperturaCaja' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesBloqueosAperturaCaja.Fecha_InicialColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha_Final() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesBloqueosAperturaCaja.Fecha_FinalColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Final' in table 'TerminalesBloqueosAperturaCaja' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesBloqueosAperturaCaja.Fecha_FinalColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFecha_InicialNull() As Boolean
+            Return Me.IsNull(Me.tableTerminalesBloqueosAperturaCaja.Fecha_InicialColumn)
+        End Function
+
+        Public Sub SetFecha_InicialNull()
+            Me(Me.tableTerminalesBloqueosAperturaCaja.Fecha_InicialColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFecha_FinalNull() As Boolean
+            Return Me.IsNull(Me.tableTerminalesBloqueosAperturaCaja.Fecha_FinalColumn)
+        End Function
+
+        Public Sub SetFecha_FinalNull()
+            Me(Me.tableTerminalesBloqueosAperturaCaja.Fecha_FinalColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class TerminalesBloqueosAperturaCajaRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As TerminalesBloqueosAperturaCajaRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As TerminalesBloqueosAperturaCajaRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As TerminalesBloqueosAperturaCajaRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class Terminales_ExtraParamsDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Terminales_ExtraParamsRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnOpcionParaCerrarAlCobrar As Global.System.Data.DataColumn
+
+        Private columnAbrirCajonDespuesDeCerrar As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Terminales_ExtraParams"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property OpcionParaCerrarAlCobrarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOpcionParaCerrarAlCobrar
+            End Get
+        End Property
+
+        Public ReadOnly Property AbrirCajonDespuesDeCerrarColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAbrirCajonDespuesDeCerrar
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Terminales_ExtraParamsRow
+            Get
+                Return CType(Me.Rows(index),Terminales_ExtraParamsRow)
+            End Get
+        End Property
+
+        Public Event Terminales_ExtraParamsRowChanging As Terminales_ExtraParamsRowChangeEventHandler
+
+        Public Event Terminales_ExtraParamsRowChanged As Terminales_ExtraParamsRowChangeEventHandler
+
+        Public Event Terminales_ExtraParamsRowDeleting As Terminales_ExtraParamsRowChangeEventHandler
+
+        Public Event Terminales_ExtraParamsRowDeleted As Terminales_ExtraParamsRowChangeEventHandler
+
+        Public Overloads Sub AddTerminales_ExtraParamsRow(ByVal row As Terminales_ExtraParamsRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTerminales_ExtraParamsRow(ByVal Codigo As Decimal, ByVal OpcionParaCerrarAlCobrar As Integer, ByVal AbrirCajonDespuesDeCerrar As Boolean) As Terminales_ExtraParamsRow
+            Dim rowTerminales_ExtraParamsRow As Terminales_ExtraParamsRow = CType(Me.NewRow,Terminales_ExtraParamsRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, OpcionParaCerrarAlCobrar, AbrirCajonDespuesDeCerrar}
+            rowTerminales_ExtraParamsRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTerminales_ExtraParamsRow)
+            Return rowTerminales_ExtraParamsRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As Terminales_ExtraParamsRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),Terminales_ExtraParamsRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Terminales_ExtraParamsDataTable = CType(MyBase.Clone,Terminales_ExtraParamsDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Terminales_ExtraParamsDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnOpcionParaCerrarAlCobrar = MyBase.Columns("OpcionParaCerrarAlCobrar")
+            Me.columnAbrirCajonDespuesDeCerrar = MyBase.Columns("AbrirCajonDespuesDeCerrar")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnOpcionParaCerrarAlCobrar = New Global.System.Data.DataColumn("OpcionParaCerrarAlCobrar", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOpcionParaCerrarAlCobrar)
+            Me.columnAbrirCajonDespuesDeCerrar = New Global.System.Data.DataColumn("AbrirCajonDespuesDeCerrar", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAbrirCajonDespuesDeCerrar)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewTerminales_ExtraParamsRow() As Terminales_ExtraParamsRow
+            Return CType(Me.NewRow,Terminales_ExtraParamsRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Terminales_ExtraParamsRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Terminales_ExtraParamsRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Terminales_ExtraParamsRowChanged(Me, New Terminales_ExtraParamsRowChangeEvent(CType(e.Row,Terminales_ExtraParamsRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Terminales_ExtraParamsRowChanging(Me, New Terminales_ExtraParamsRowChangeEvent(CType(e.Row,Terminales_ExtraParamsRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Terminales_ExtraParamsRowDeleted(Me, New Terminales_ExtraParamsRowChangeEvent(CType(e.Row,Terminales_ExtraParamsRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Terminales_ExtraParamsRowDeleting(Me, New Terminales_ExtraParamsRowChangeEvent(CType(e.Row,Terminales_ExtraParamsRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTerminales_ExtraParamsRow(ByVal row As Terminales_ExtraParamsRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Terminales_ExtraParamsRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableTerminales_ExtraParams As Terminales_ExtraParamsDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTerminales_ExtraParams = CType(Me.Table,Terminales_ExtraParamsDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminales_ExtraParams.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Terminales_ExtraParams' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminales_ExtraParams.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property OpcionParaCerrarAlCobrar() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminales_ExtraParams.OpcionParaCerrarAlCobrarColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OpcionParaCerrarAlCobrar' in table 'Terminales_ExtraParams' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminales_ExtraParams.OpcionParaCerrarAlCobrarColumn) = value
+            End Set
+        End Property
+
+        Public Property AbrirCajonDespuesDeCerrar() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminales_ExtraParams.AbrirCajonDespuesDeCerrarColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AbrirCajonDespuesDeCerrar' in table 'Terminales_ExtraParams' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminales_ExtraParams.AbrirCajonDespuesDeCerrarColumn) = value
+            End Set
+        End Property
+
+        Public Function IsOpcionParaCerrarAlCobrarNull() As Boolean
+            Return Me.IsNull(Me.tableTerminales_ExtraParams.OpcionParaCerrarAlCobrarColumn)
+        End Function
+
+        Public Sub SetOpcionParaCerrarAlCobrarNull()
+            Me(Me.tableTerminales_ExtraParams.OpcionParaCerrarAlCobrarColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAbrirCajonDespuesDeCerrarNull() As Boolean
+            Return Me.IsNull(Me.tableTerminales_ExtraParams.AbrirCajonDespuesDeCerrarColumn)
+        End Function
+
+        Public Sub SetAbrirCajonDespuesDeCerrarNull()
+            Me(Me.tableTerminales_ExtraParams.AbrirCajonDespuesDeCerrarColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class Terminales_ExtraParamsRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Terminales_ExtraParamsRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Terminales_ExtraParamsRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Terminales_ExtraParamsRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
 
 Namespace DsTerminalesTableAdapters
