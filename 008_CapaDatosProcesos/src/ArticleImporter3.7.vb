@@ -70,7 +70,7 @@ Partial Public Class ArticleImporter3
                 ' The series rows are generated only when the terminal has none. The lookups below
                 ' expect rows for movement types 0, 1, 4 and 2 and skip any type that is missing.
                 If terminal.Lin(5).Rows.Count = 0 Then
-                    terminal.akcd()
+                    terminal.CrearSeriesPorDefecto()
                 End If
                 Dim series As DsTerminales.TerminalesSeriesDataTable = terminal.Lin(5)
                 Dim serie As DsTerminales.TerminalesSeriesRow

@@ -78,7 +78,7 @@ Partial Public Class SalesReports3
             If HayQueNumerar Then
                 ' Terminal numbering is keyed on TerminalInicial, not on the TERMINAL parameter
                 ' used below.
-                SW_Numeracion = TerminalMaintenanceValidator.ObtenerNumeracionTerminal(CDec(Parametro("TerminalInicial")))
+                SW_Numeracion = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 
                 IMP.EscribirTexto(Traduc(5897) & CStr(SW_Numeracion))
             End If

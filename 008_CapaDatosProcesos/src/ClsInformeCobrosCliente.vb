@@ -43,7 +43,7 @@ Public Class SalesSummaryReport
         If ParametroSQL("OpcionListar") = "'L'" Then
 
             Dim strComparadorTerminal As String = ""
-            strComparadorTerminal = TerminalMaintenanceValidator.RangoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+            strComparadorTerminal = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
             ' An empty terminal list would leave "AND ()" in the condition. Terminal = 0 keeps the
             ' condition valid.
             If (strComparadorTerminal.Trim = "()") Then strComparadorTerminal = " (Terminal = 0) "

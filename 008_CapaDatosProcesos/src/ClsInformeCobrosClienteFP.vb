@@ -43,7 +43,7 @@ Partial Public Class DeliveryNoteListing
         If ParametroSQL("OpcionListar") = "'L'" Then
 
             Dim strComparadorTerminal As String = ""
-            strComparadorTerminal = TerminalMaintenanceValidator.RangoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+            strComparadorTerminal = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
             ' The fallback ends in a space because the literal that follows starts with "AND"
             ' without one.
             If (strComparadorTerminal.Trim = "()") Then strComparadorTerminal = " (Terminal = 0) "
@@ -157,9 +157,9 @@ Partial Public Class DeliveryNoteListing
         Ta.FillMasivo(dtTerminales, "*", "Terminales", "", "", False, True, "")
         ' strDescFP is reused here to carry the descriptions of both ends of the terminal range to
         ' the report.
-        strDescFP = TerminalMaintenanceValidator.DescripcionTerminal(ParametroDec("TerminalInicial"))
+        strDescFP = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
         AsignarParametro("DescTermIni", strDescFP, True)
-        strDescFP = TerminalMaintenanceValidator.DescripcionTerminal(ParametroDec("TerminalFinal"))
+        strDescFP = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
         AsignarParametro("DescTermFin", strDescFP, True)
 
         EnlazarListado(dtAlbaranesNuevo)

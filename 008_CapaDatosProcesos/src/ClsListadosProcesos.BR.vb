@@ -99,7 +99,7 @@ Partial Public Class SalesReports3
                 ClsImp.EscribirTexto(Traducs.Traducs.Traduc(5891) & MyBase.Parametro("Turno").ToString())
                 ClsImp.EscribirTexto(Traducs.Traducs.Traduc(4270) & CStr(Terminales(rb)))
 
-                DescTerminal = TerminalMaintenanceValidator.akeb(Terminales(rb))
+                DescTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Terminales(rb))
                 ClsImp.EscribirTexto(DescTerminal)
 
                 If aaya Then
@@ -109,7 +109,7 @@ Partial Public Class SalesReports3
                 If HayQueNumerar Then
                     ' The number comes from the TerminalInicial parameter, not from
                     ' Terminales(rb), so every terminal block shows the same value.
-                    identerminal = TerminalMaintenanceValidator.akdq(CDec(MyBase.Parametro("TerminalInicial")))
+                    identerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(MyBase.Parametro("TerminalInicial")))
                     ClsImp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(identerminal))
                 End If
 

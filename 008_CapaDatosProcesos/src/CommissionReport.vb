@@ -66,7 +66,7 @@ Partial Public Class SalesReports3
             If numbering Then
                 ' CDec throws if TerminalInicial is not numeric. This only runs when numbering is
                 ' on.
-                number = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                number = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 printer.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(number))
             End If
             Dim commissionTotal As Decimal = 0D

@@ -51,7 +51,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'L'" Then
                 Dim Lista As String
                 Lista = ""
-                Lista = TerminalMaintenanceValidator.ListaTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Lista = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty list would leave a bare "()" in the WHERE clause. Terminal = 0 keeps
                 ' the SQL valid.
                 If Lista.Trim = "()" Then
@@ -296,7 +296,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'L'" Then
                 Dim Lista As String
                 Lista = ""
-                Lista = TerminalMaintenanceValidator.ListaTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Lista = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If Lista.Trim = "()" Then
                     Lista = " (Terminal = 0) "
                 End If

@@ -38,7 +38,7 @@ Partial Public Class SalesReports3
             Dim filtroTerminales As String
             If ParametroSQL("OpcionListar") = "'L'" Then
                 filtroTerminales = ""
-                filtroTerminales = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "dbo.Documentos_Cabecera.")
+                filtroTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "dbo.Documentos_Cabecera.")
                 ' An empty terminal selection produces "()", which is not valid SQL. It is
                 ' replaced with a complete condition so the WHERE clause still parses.
                 If filtroTerminales.Trim = "()" Then filtroTerminales = " (Documentos_Cabecera.Terminal = 0) "

@@ -74,10 +74,10 @@ Partial Public Class SalesReports3
             InforImp.EscribirTexto(Traduc(5890) & "   : " & CStr(CDate(Parametro("FechaFinal"))))
             InforImp.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString)
             InforImp.EscribirTexto(Traduc(4270) & CStr(CDec(Parametro("TerminalInicial"))))
-            strnumerovisible = TerminalMaintenanceValidator.akeb(CDec(Parametro("TerminalInicial")))
+            strnumerovisible = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(Parametro("TerminalInicial")))
             InforImp.EscribirTexto(strnumerovisible)
             InforImp.EscribirTexto(Traduc(4270) & CStr(CDec(Parametro("TerminalFinal"))))
-            strnumerovisible = TerminalMaintenanceValidator.akeb(CDec(Parametro("TerminalFinal")))
+            strnumerovisible = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(Parametro("TerminalFinal")))
             InforImp.EscribirTexto(strnumerovisible)
 
             If aaya Then
@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
             ' The number shown comes from the initial terminal only, even when the range covers
             ' several terminals.
             If hay_que_numerar Then
-                wnalbara = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                wnalbara = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 InforImp.EscribirTexto(Traduc(5897) & CStr(wnalbara))
             End If
 

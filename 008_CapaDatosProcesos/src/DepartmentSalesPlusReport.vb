@@ -270,8 +270,8 @@ Partial Class SalesReports
                 ParamNif = ""
             End If
 
-            Dim tmpTermIni As String = TerminalMaintenanceValidator.GetTerminalName(ParametroDec("TerminalInicial"))
-            Dim tmpTermFin As String = TerminalMaintenanceValidator.GetTerminalName(ParametroDec("TerminalFinal"))
+            Dim tmpTermIni As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
+            Dim tmpTermFin As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             Dim tmpSalonIni As String = SalonLookup.GetSalonName(ParametroDec("SalonInicial"))
             Dim tmpSalonFin As String = SalonLookup.GetSalonName(ParametroDec("SalonFinal"))
             Dim tmpDeparIni As String = DepartmentLookup.GetDepartmentName(ParametroDec("DeparInicial"), True)

@@ -79,7 +79,7 @@ Partial Public Class SalesReports3
                 ig.EscribirTexto(Traducs.Traducs.Traduc(5890) & "   : " & CStr(CDate(Parametro("FechaFinal"))))
                 ig.EscribirTexto(Traducs.Traducs.Traduc(5891) & Parametro("Turno").ToString)
                 ig.EscribirTexto(Traducs.Traducs.Traduc(4270) & CStr(terminales(indice)))
-                nombreTerminal = TerminalMaintenanceValidator.ObtenerNombreTerminal(terminales(indice))
+                nombreTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(terminales(indice))
                 ig.EscribirTexto(nombreTerminal)
 
                 If ParamVisualizarHora Then ig.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)

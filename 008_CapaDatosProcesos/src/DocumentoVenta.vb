@@ -1594,7 +1594,7 @@ Partial Public Class DocumentoVenta
             Datos.DocPagosImpresionAux.Clear()
             For Each R As DataRow In DirectCast(Lin(8), DsDocumentos.Documentos_PagosDataTable).Select()
                 Dim PagoDoc As DsDocumentos.Documentos_PagosRow = DirectCast(R, DsDocumentos.Documentos_PagosRow)
-                Datos.DocPagosImpresionAux.AddDocPagosImpresionAuxRow(PagoDoc.Serie, PagoDoc.Numero, PagoDoc.Linea, PagoDoc.Forma_Pago, PaymentFormNames.FindPaymentMethod(PagoDoc.Forma_Pago), PagoDoc.Importe_Pago, PagoDoc.Fecha_Pago, PagoDoc.TPV_Pago, TerminalMaintenanceValidator.NombreTerminal(PagoDoc.TPV_Pago), PagoDoc.Pago_Aplazado, PagoDoc.Cobro_De_Remesa_Pago)
+                Datos.DocPagosImpresionAux.AddDocPagosImpresionAuxRow(PagoDoc.Serie, PagoDoc.Numero, PagoDoc.Linea, PagoDoc.Forma_Pago, PaymentFormNames.FindPaymentMethod(PagoDoc.Forma_Pago), PagoDoc.Importe_Pago, PagoDoc.Fecha_Pago, PagoDoc.TPV_Pago, TerminalMaintenanceValidator.ObtenerDescripcionTerminal(PagoDoc.TPV_Pago), PagoDoc.Pago_Aplazado, PagoDoc.Cobro_De_Remesa_Pago)
             Next
         End If
 
@@ -1611,7 +1611,7 @@ Partial Public Class DocumentoVenta
             ' amount still owed. Example: total 50.00 with 20.00 paid gives 30.00, marked as
             ' deferred. It is added before the slot loop below, so it occupies one of the five
             ' printed payment slots.
-            Datos.DocPagosImpresionAux.AddDocPagosImpresionAuxRow(CabImpresion.Serie, CabImpresion.Numero, MaxLinea + 1, 0, Traduc(5889), FPrecioParaTotal(Cabecera.Total_Con_Propina - Pagado), Date.Now, CabImpresion.Terminal, TerminalMaintenanceValidator.NombreTerminal(CabImpresion.Terminal), True, False)
+            Datos.DocPagosImpresionAux.AddDocPagosImpresionAuxRow(CabImpresion.Serie, CabImpresion.Numero, MaxLinea + 1, 0, Traduc(5889), FPrecioParaTotal(Cabecera.Total_Con_Propina - Pagado), Date.Now, CabImpresion.Terminal, TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CabImpresion.Terminal), True, False)
         End If
 
         Dim PagosImp As DsDocumentos.DocPagosImpresionAuxRow() = DirectCast(Datos.DocPagosImpresionAux.Select(), DsDocumentos.DocPagosImpresionAuxRow())

@@ -70,7 +70,7 @@ Partial Public Class CashCountReport
         ' The two numbering options are independent. If both are set, two lines with the same
         ' caption print, and alTerminal holds the second value afterwards.
         If blnHayqNumerar Then
-            alTerminal = TerminalMaintenanceValidator.akdq(Parametro("TerminalInicial"))
+            alTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
             Imp.EscribirTexto(Traducs.Traducs.Traduc(5897) + alTerminal.ToString)
         End If
         If blnHayqNumerarDos Then

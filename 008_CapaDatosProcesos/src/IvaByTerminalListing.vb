@@ -104,7 +104,7 @@ Partial Public Class SalesReports3
                 m_clsImpresionGeneral.EscribirTexto(Traduc(5891) & Me.Parametro("Turno").ToString)
 
                 m_clsImpresionGeneral.EscribirTexto(Traduc(4270) & term(y))
-                FechaT = TerminalMaintenanceValidator.akeb(term(y))
+                FechaT = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(term(y))
                 m_clsImpresionGeneral.EscribirTexto(FechaT)
 
                 If aaya Then
@@ -115,7 +115,7 @@ Partial Public Class SalesReports3
 
                 ' Se Imprime el terminal actual que se va a cerrar
                 If Numerando Then
-                    NumTerm = TerminalMaintenanceValidator.akdq(CDec(Me.Parametro("TerminalInicial")))
+                    NumTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Me.Parametro("TerminalInicial")))
                     m_clsImpresionGeneral.EscribirTexto(Traduc(5897) & NumTerm)
                 End If
 

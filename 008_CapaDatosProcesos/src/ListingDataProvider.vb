@@ -29,7 +29,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim filtroTerminales As String = TerminalMaintenanceValidator.FiltroTerminalesLista(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim filtroTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal list would leave "()" in the expression, so a single condition
                 ' on terminal 0 is used instead.
                 If filtroTerminales.Trim = "()" Then

@@ -128,7 +128,7 @@ Partial Public Class SalesReports3
                 zClsImp.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString)
 
                 zClsImp.EscribirTexto(Traduc(4270) & ArrayTerm(IndiceTerm))
-                CodTerminal = TerminalMaintenanceValidator.TerminalCodigo(ArrayTerm(IndiceTerm))
+                CodTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ArrayTerm(IndiceTerm))
 
                 zClsImp.EscribirTexto(CodTerminal)
                 If Comprobar_Fiscal Then
@@ -137,7 +137,7 @@ Partial Public Class SalesReports3
 
                 'Forzamos Numeración por Cada Terminal
                 If HayQueNumerar Then
-                    TerminalFiscal = TerminalMaintenanceValidator.TerminalFiscal(Parametro("TerminalInicial"))
+                    TerminalFiscal = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                     zClsImp.EscribirTexto(Traduc(5897) & TerminalFiscal) 'Cod. Fiscal
                 End If
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
@@ -339,7 +339,7 @@ Partial Public Class SalesReports3
             'Seleccionamos terminales que nos han pedido...
             If ParametroSQL("OpcionListar") = "'L'" Then
 
-                OrdenTerminales = TerminalMaintenanceValidator.LgoTerminales(CType(ParametroDec("TerminalInicial"), Decimal), CType(ParametroDec("TerminalFinal"), Decimal), "")
+                OrdenTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(CType(ParametroDec("TerminalInicial"), Decimal), CType(ParametroDec("TerminalFinal"), Decimal), "")
 
                 ' An empty terminal list would leave "()" in the filter. " (Terminal = 0) " keeps
                 ' the expression well formed and keeps the surrounding spaces that "AND" & ... &

@@ -40,7 +40,7 @@ Partial Public Class PaymentMethodListing
 
         If ParametroSQL("OpcionListar") = "'L'" Then
 
-            Dim Condicion As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+            Dim Condicion As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
             ' An empty "()" would make the WHERE clause invalid. The fallback keeps it parseable,
             ' so only terminal 0 matches.
             If Condicion.Trim = "()" Then Condicion = " (Terminal = 0) "
@@ -284,7 +284,7 @@ Partial Public Class PaymentMethodListing
         If HayQueNumerar Then
             ' The starting document number comes from TerminalInicial only, whichever listing
             ' option is chosen.
-            DocIni = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+            DocIni = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
             oImp.EscribirTexto(Traducs.Traducs.Traduc(5897) & DocIni)
         End If
 

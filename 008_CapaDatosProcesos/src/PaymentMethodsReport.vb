@@ -95,8 +95,8 @@ Partial Class SalesReports
                 Importe_Por_Forma_Pago(cont) = 0
             Next
 
-            Dim txtVTI As String = TerminalMaintenanceValidator.GetTerminalName(ParametroDec("TerminalInicial"))
-            Dim txtVTF As String = TerminalMaintenanceValidator.GetTerminalName(ParametroDec("TerminalFinal"))
+            Dim txtVTI As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
+            Dim txtVTF As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             ' Column titles follow the same slot order. Unused slots pass code 0.
             Dim txtFP1 As String = PaymentFormNames.FindPaymentMethod(formas_grupal(1))
             Dim txtFP2 As String = PaymentFormNames.FindPaymentMethod(formas_grupal(2))

@@ -48,7 +48,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'L'" Then
                 Dim sTs As String
-                sTs = TerminalMaintenanceValidator.CondicionTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                sTs = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
                 ' An empty terminal list comes back as "()", which is not a valid condition. It is
                 ' replaced by Terminal = 0 so the query still runs and matches only terminal 0.

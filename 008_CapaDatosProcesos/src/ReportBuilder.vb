@@ -43,10 +43,10 @@ Partial Public Class ReportBuilder
         ' Equal shifts print one shift label; otherwise both the start and end shifts are printed.
         If turnoInicial = turnoFinal Then ' Rango de turnos
 
-            asunto &= $"{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(5421)).Trim()}: {turnoInicial} - {TerminalMaintenanceValidator.akeb(turnoInicial)}, "
+            asunto &= $"{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(5421)).Trim()}: {turnoInicial} - {TerminalMaintenanceValidator.ObtenerDescripcionTerminal(turnoInicial)}, "
 
         Else
-            asunto &= $"{Traducs.Traducs.Traduc(20325)}: {turnoInicial} - {TerminalMaintenanceValidator.akeb(turnoInicial)}, {Traducs.Traducs.Traduc(20326)}: {turnoFinal} - {TerminalMaintenanceValidator.akeb(turnoFinal)}, "
+            asunto &= $"{Traducs.Traducs.Traduc(20325)}: {turnoInicial} - {TerminalMaintenanceValidator.ObtenerDescripcionTerminal(turnoInicial)}, {Traducs.Traducs.Traduc(20326)}: {turnoFinal} - {TerminalMaintenanceValidator.ObtenerDescripcionTerminal(turnoFinal)}, "
         End If
 
         ' Rango de fechas

@@ -182,8 +182,8 @@ Public Class SalesReports
             Ta.FillMasivo(oDtTerminales, "*", "Terminales", "", "Codigo", False, True, "")
 
             ' The numeric range bounds are turned into descriptions for the report heading.
-            Dim TerminalIni As String = TerminalMaintenanceValidator.GetTerminalDescription(ParametroDec("TerminalInicial"))
-            Dim TerminalFin As String = TerminalMaintenanceValidator.GetTerminalDescription(ParametroDec("TerminalFinal"))
+            Dim TerminalIni As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
+            Dim TerminalFin As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             '... Titulos Comunes
             Dim DescTurno1 As String = ShiftDescriber.GetShiftDescription(1)
             Dim DescTurno2 As String = ShiftDescriber.GetShiftDescription(2)
@@ -354,8 +354,8 @@ Public Class SalesReports
             Dim oDtTerminales As New DsTerminales.TerminalesDataTable
             Ta.FillMasivo(oDtTerminales, "*", "Terminales", "", "Codigo", False, True, "")
 
-            Dim TerminalIni As String = TerminalMaintenanceValidator.GetTerminalDescription(ParametroDec("TerminalInicial"))
-            Dim TerminalFin As String = TerminalMaintenanceValidator.GetTerminalDescription(ParametroDec("TerminalFinal"))
+            Dim TerminalIni As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
+            Dim TerminalFin As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             '... Titulos Comunes
             Dim DescTurno1 As String = ShiftDescriber.GetShiftDescription(1)
             Dim DescTurno2 As String = ShiftDescriber.GetShiftDescription(2)

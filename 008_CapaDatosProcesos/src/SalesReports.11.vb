@@ -143,8 +143,8 @@ Partial Class SalesReports
 
             ' Descriptions of the range limits, passed to the report header through the parameters
             ' below.
-            TerminalInicial = TerminalMaintenanceValidator.GetTerminalDescription(ParametroDec("TerminalInicial"))
-            TerminalFinal = TerminalMaintenanceValidator.GetTerminalDescription(ParametroDec("TerminalFinal"))
+            TerminalInicial = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
+            TerminalFinal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             DeparInicialT = DepartmentLookup.GetDepartmentDescription(ParametroDec("DeparIni"), True)
             DeparFinalT = DepartmentLookup.GetDepartmentDescription(ParametroDec("DeparFin"), True)
 

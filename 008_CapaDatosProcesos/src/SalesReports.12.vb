@@ -194,7 +194,7 @@ Public Class SalesReports
                     For d As Integer = 0 To 99
                         If porcen(d) <> 0 Then
                             IndPero += 1
-                            desterm = TerminalMaintenanceValidator.akeb(TerRec)
+                            desterm = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TerRec)
                             ' The 1 in the eighth argument marks rows from the Tipo 6 pass.
                             L_General.axgx(IndPero, ListaFecha(a), BaseImp(d), porcen(d), cuantia(d), TerRec, numver, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, PriSerie, desterm, ListaSerie(b), "", "", "", "", "", "", "")
                         End If
@@ -353,7 +353,7 @@ Public Class SalesReports
                     For d As Integer = 0 To 99
                         If porcen(d) <> 0 Then
                             IndPero += 1
-                            desterm = TerminalMaintenanceValidator.akeb(TerRec)
+                            desterm = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TerRec)
                             ' The 2 in the eighth argument marks rows from the Tipo 1 pass.
                             L_General.axgx(IndPero, ListaFecha(a), BaseImp(d), porcen(d), cuantia(d), TerRec, numver, 2, 0, 0, 0, 0, 0, 0, 0, 0, 0, PriSerie, desterm, ListaSerie(b), "", "", "", "", "", "", "")
                         End If
@@ -537,10 +537,10 @@ Public Class SalesReports
 
 
             ' Header labels for the terminal and dining-room range ends shown on the report.
-            Dim situadoen1 As String = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalInicial"))
+            Dim situadoen1 As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
             AsignarParametro("v1", TituloListado, True)
             AsignarParametro("DescTermIni", situadoen1, True)
-            situadoen1 = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalFinal"))
+            situadoen1 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             AsignarParametro("DescTermFin", situadoen1, True)
             situadoen1 = SalonLookup.bljx(ParametroDec("SalonInicial"))
             AsignarParametro("DescSalonIni", situadoen1, True)

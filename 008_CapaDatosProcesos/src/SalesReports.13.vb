@@ -288,7 +288,7 @@ Partial Public Class SalesReports
 
             Ta.FillMasivo(Tabla, cCampos, cEstructura, cFiltro, "Fecha", False, True, cGroup)
 
-            Dim TblALMACEN As DataTable = TerminalMaintenanceValidator.akeu()
+            Dim TblALMACEN As DataTable = TerminalMaintenanceValidator.TablaTerminales()
 
             Dim RwALMACEN As DataRow
 

@@ -152,7 +152,7 @@ Partial Public Class SalesReports
                 ' with their closing time and zero amounts.
                 If drArq.Estado_Caja = 0 Then
                 Else
-                    xNombre = TerminalMaintenanceValidator.akeb(drArq.Terminal)
+                    xNombre = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(drArq.Terminal)
                     dtZonas.aeki(0, 0, xNombre, 0, 0, 0, 0, 0, drArq.Fecha_Cierre_Caja)
                 End If
             Next

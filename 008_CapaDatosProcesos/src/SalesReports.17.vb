@@ -102,7 +102,7 @@ Partial Public Class SalesReports
                         ReDim Preserve DescTerminales(PosTerm)
                     End If
                     CodigosTerminal(PosTerm) = Terminal
-                    DescTerminales(PosTerm) = TerminalMaintenanceValidator.akeb(Terminal)
+                    DescTerminales(PosTerm) = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Terminal)
                 End If
             Next
 
@@ -684,9 +684,9 @@ Partial Public Class SalesReports
             Next
 
             Dim DesTerminal As String
-            DesTerminal = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalInicial"))
+            DesTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
             Me.AsignarParametro("DescTermIni", DesTerminal, True)
-            DesTerminal = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalFinal"))
+            DesTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             Me.AsignarParametro("DescTermFin", DesTerminal, True)
 
             Me.AsignarParametro("FP1", Fp1, True)

@@ -226,9 +226,9 @@ Public Class SalesReports
 
       ' The terminal bounds are passed as text so the report header shows their descriptions, not
       ' the raw numbers.
-      StrTerminal = TerminalMaintenanceValidator.akeb(Me.ParametroDec("TerminalInicial"))
+      StrTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Me.ParametroDec("TerminalInicial"))
       Me.AsignarParametro("DescTermIni", StrTerminal, True)
-      StrTerminal = TerminalMaintenanceValidator.akeb(Me.ParametroDec("TerminalFinal"))
+      StrTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Me.ParametroDec("TerminalFinal"))
       Me.AsignarParametro("DescTermFin", StrTerminal, True)
 
       'Realmente lo que necesitamos es ordernar por el primer varchar de la tabla pero como no queremos perder el tiempo hacemos esta trampilla.
@@ -654,9 +654,9 @@ Public Class SalesReports
 
       'MASCARAMOS Terminales--------------------------------------------
       Dim StrTerminal As String
-      StrTerminal = TerminalMaintenanceValidator.akeb(Me.ParametroDec("TerminalInicial"))
+      StrTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Me.ParametroDec("TerminalInicial"))
       Me.AsignarParametro("DescTermIni", StrTerminal, True)
-      StrTerminal = TerminalMaintenanceValidator.akeb(Me.ParametroDec("TerminalFinal"))
+      StrTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Me.ParametroDec("TerminalFinal"))
       Me.AsignarParametro("DescTermFin", StrTerminal, True)
       ' Tells the report which date the rows carry.
       Me.AsignarParametro("PorFechaFra", FechaPor, True)

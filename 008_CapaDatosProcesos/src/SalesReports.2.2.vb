@@ -259,8 +259,8 @@ Partial Public Class SalesReports
             AsignarParametro("DescIva3", DescIva3)
 
             ' CDec throws unless the terminal parameters arrive as plain numeric text.
-            AsignarParametro("NombreTerminalInicial", TerminalMaintenanceValidator.akeb(CDec(ParametroSQL("TerminalInicial"))))
-            AsignarParametro("NombreTerminalFinal", TerminalMaintenanceValidator.akeb(CDec(ParametroSQL("TerminalFinal"))))
+            AsignarParametro("NombreTerminalInicial", TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(ParametroSQL("TerminalInicial"))))
+            AsignarParametro("NombreTerminalFinal", TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(ParametroSQL("TerminalFinal"))))
 
             AsignarParametro("Titulo", TituloListado)
 

@@ -15,7 +15,7 @@ Partial Public Class SalesReports
             ' Searchs
             sKeyTer = ""
             Turno = ""
-            Turno = TerminalMaintenanceValidator.ObtenerKeyTerminales(Me.ParametroDec("LocalInicial"), Me.ParametroDec("LocalFinal"), "")
+            Turno = TerminalMaintenanceValidator.FiltroLocalesTerminales(Me.ParametroDec("LocalInicial"), Me.ParametroDec("LocalFinal"), "")
             ' An empty terminal list leaves "()" in the filter. Terminal = 0 keeps the expression
             ' usable.
             If Turno.Trim = "()" Then

@@ -45,7 +45,7 @@ Public Class SalesReports
             Dim QueryTerm As String
             If asao = "L" Then
                 QueryTerm = ""
-                QueryTerm = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                QueryTerm = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' When akcu yields only empty parentheses, the filter falls back to Terminal = 0
                 ' rather than leaving an empty condition.
                 If QueryTerm.Trim = "()" Then
@@ -199,13 +199,13 @@ Public Class SalesReports
                     ' terminal number. In "T" mode TCBID is the terminal itself and TTiempo2 is 0,
                     ' so the lookup below must use the field that matches the mode.
                     If asao = "L" Then
-                        TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
+                        TCBID = TerminalMaintenanceValidator.ObtenerCodigoLocal(TTer(PLUr1))
                         TUANT = LocalNameResolver.aipq(TCBID)
                         TTiempo2 = TTer(PLUr1)
-                        TTiempoDesc = TerminalMaintenanceValidator.akeb(TTiempo2)
+                        TTiempoDesc = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TTiempo2)
                     Else
                         TCBID = TTer(PLUr1)
-                        TUANT = TerminalMaintenanceValidator.akeb(TCBID)
+                        TUANT = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TCBID)
                         TTiempo2 = 0
                         TTiempoDesc = ""
                     End If
@@ -278,7 +278,7 @@ Public Class SalesReports
             Dim QueryTerm As String
             If asap = "L" Then
                 QueryTerm = ""
-                QueryTerm = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                QueryTerm = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If QueryTerm.Trim = "()" Then
                     QueryTerm = " (Terminal = 0) "
                 End If
@@ -341,13 +341,13 @@ Public Class SalesReports
                         End If
                     Next
                     If asap = "L" Then
-                        TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
+                        TCBID = TerminalMaintenanceValidator.ObtenerCodigoLocal(TTer(PLUr1))
                         TUANT = LocalNameResolver.aipq(TCBID)
                         TTiempo2 = TTer(PLUr1)
-                        TTiempoDesc = TerminalMaintenanceValidator.akeb(TTiempo2)
+                        TTiempoDesc = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TTiempo2)
                     Else
                         TCBID = TTer(PLUr1)
-                        TUANT = TerminalMaintenanceValidator.akeb(TCBID)
+                        TUANT = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TCBID)
                         TTiempo2 = 0
                         TTiempoDesc = ""
                     End If
@@ -437,13 +437,13 @@ Public Class SalesReports
                     Next
                     'Sweden
                     If asap = "L" Then
-                        TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
+                        TCBID = TerminalMaintenanceValidator.ObtenerCodigoLocal(TTer(PLUr1))
                         TUANT = LocalNameResolver.aipq(TCBID)
                         TTiempo2 = TTer(PLUr1)
-                        TTiempoDesc = TerminalMaintenanceValidator.akeb(TTiempo2)
+                        TTiempoDesc = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TTiempo2)
                     Else
                         TCBID = TTer(PLUr1)
-                        TUANT = TerminalMaintenanceValidator.akeb(TCBID)
+                        TUANT = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TCBID)
                         TTiempo2 = 0
                         TTiempoDesc = ""
                     End If

@@ -93,7 +93,7 @@ Partial Public Class SalesReports
                             End If
                         End If
 
-                        Zona = TerminalMaintenanceValidator.ZonaTerminal(TermCli)
+                        Zona = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TermCli)
 
                         ' Insertamos en los registros llenos del liquidado
                         DtInf.AddGeneralRow(LiCliente, _
@@ -161,7 +161,7 @@ Partial Public Class SalesReports
                     End If
                 End If
 
-                Zona = TerminalMaintenanceValidator.ZonaTerminal(TermCli)
+                Zona = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TermCli)
 
                 ' Insertamos en los registros llenos del liquidado
                 DtInf.AddGeneralRow(LiCliente, _

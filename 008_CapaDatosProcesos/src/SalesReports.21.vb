@@ -176,7 +176,7 @@ Partial Public Class SalesReports
 
                 ' The display form of the terminal is worked out once per count row and shared by
                 ' all of that row's shift rows.
-                Terminal = TerminalMaintenanceValidator.akeb(RegCaj.Terminal)
+                Terminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(RegCaj.Terminal)
 
                 ' A shift adds a report row only when its state is above zero. A count row with
                 ' all five states at zero adds nothing, although its ten sums were still queried.

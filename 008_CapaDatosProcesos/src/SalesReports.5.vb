@@ -72,7 +72,7 @@ Partial Public Class SalesReports
                     Next
                     If Not SearchLin Then
                         ContLineas = ContLineas + 1
-                        TerminalNombre = TerminalMaintenanceValidator.akeb(TerminalAnt)
+                        TerminalNombre = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TerminalAnt)
 
                         ' Weekday numbering runs from Monday as 1 to Sunday as 7, unlike
                         ' DayOfWeek, where Sunday is 0.
@@ -121,7 +121,7 @@ Partial Public Class SalesReports
                 Next
                 If Not SearchLin Then
                     ContLineas = ContLineas + 1
-                    TerminalNombre = TerminalMaintenanceValidator.akeb(TerminalAnt)
+                    TerminalNombre = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TerminalAnt)
 
                     If FechaAnt.DayOfWeek = DayOfWeek.Monday Then DiaSemana = 1
                     If FechaAnt.DayOfWeek = DayOfWeek.Tuesday Then DiaSemana = 2
@@ -137,10 +137,10 @@ Partial Public Class SalesReports
 
             ' The header shows names for the requested range bounds, not for the terminals that
             ' actually had sales.
-            TerminalNombre = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalInicial"))
+            TerminalNombre = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
             AsignarParametro("v1", TituloListado, True)
             AsignarParametro("DescTermIni", TerminalNombre, True)
-            TerminalNombre = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalFinal"))
+            TerminalNombre = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             AsignarParametro("DescTermFin", TerminalNombre, True)
             ' The same table feeds the main report and both subreports.
             Me.EnlazarListado(DtLi)

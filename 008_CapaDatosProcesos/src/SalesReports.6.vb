@@ -344,7 +344,7 @@ Partial Public Class SalesReports
             Dim Sumas As String
 
             Dim LocalesSQL As String = ""
-            LocalesSQL = TerminalMaintenanceValidator.akcu(ParametroDec("LocalIni"), ParametroDec("LocalFin"), "")
+            LocalesSQL = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("LocalIni"), ParametroDec("LocalFin"), "")
             ' An empty list from akcu becomes Terminal = 0, which keeps the WHERE clause well
             ' formed and matches no rows. The leading space is needed because the "AND" before it
             ' has no trailing space.

@@ -43,7 +43,7 @@ Partial Class SalesReports
          Dim DtsLoc As LocalesDataTable
          Dim drMovdescuento As DtEspecial41Row
 
-         lsLocales = TerminalMaintenanceValidator.akcu(ParametroDec("LocalIni"), ParametroDec("LocalFin"), "")
+         lsLocales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("LocalIni"), ParametroDec("LocalFin"), "")
 
          ' An empty list "()" would leave the WHERE clause invalid. Terminal = 0 keeps the query
          ' runnable.
@@ -59,7 +59,7 @@ Partial Class SalesReports
          ' same holds for the two cancellation sections and for invitations.
          ndxTipoMov += 1
          For Each drTerminal In dtTerminal.Select
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drTerminal("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drTerminal("Terminal"))
             ' This row counter is never reset, so row numbers keep rising across all sections of
             ' the report.
             ndxLinTerum += 1
@@ -78,7 +78,7 @@ Partial Class SalesReports
 
          For Each drUnidMovEntrada In dtUnidadesMov.Select
 
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drUnidMovEntrada("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drUnidMovEntrada("Terminal"))
             lsFamilia = FamilyLookup.aiim(drUnidMovEntrada("CodFamilia"))
             ' The group number rises only when the family differs from the previous row's. Rows of
             ' one family share a number only while they are consecutive in the PLU order.
@@ -101,7 +101,7 @@ Partial Class SalesReports
          tDocuLin.FillMasivo(dtUnidadesMov, sqlCampos, sqlTablas, sqlCondi, "CodFamilia", False, True, sqlOrden)
 
          For Each drUnidMovEntrada In dtUnidadesMov.Select
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drUnidMovEntrada("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drUnidMovEntrada("Terminal"))
             lsFamilia = FamilyLookup.aiim(drUnidMovEntrada("CodFamilia"))
             lbDepart = False
             ' A family already in Dita reuses that row's Tipo, so combined-item rows group with
@@ -128,7 +128,7 @@ Partial Class SalesReports
          sqlOrden = "Documentos_Lineas.PLU_Aux_Combinado, Documentos_Lineas.Descripcion_Auxiliar, Articulos.CodFamilia, Documentos_Lineas.Terminal"
          tDocuLin.FillMasivo(dtUnidadesMov, sqlCampos, sqlTablas, sqlCondi, "CodFamilia", False, True, sqlOrden)
          For Each drUnidMovEntrada In dtUnidadesMov.Select
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drUnidMovEntrada("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drUnidMovEntrada("Terminal"))
             lsFamilia = FamilyLookup.aiim(drUnidMovEntrada("CodFamilia"))
             lbDepart = False
             For Each drMovdescuento In Dita.Select("Familia = " & CDec(drUnidMovEntrada("CodFamilia")))
@@ -153,7 +153,7 @@ Partial Class SalesReports
          tMovCajas.FillMasivo(dtMovCajas, sqlCampos, "Caja_Lineas", sqlCondi, "Terminal", False, True, sqlOrden)
 
          For Each drMovPorTipo In dtMovCajas.Select
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drMovPorTipo("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drMovPorTipo("Terminal"))
             ndxLinTerum += 1
             ' Each terminal and concept pair gets its own group number.
             ndxTipoMov += 1
@@ -171,7 +171,7 @@ Partial Class SalesReports
          tDocuLinVent.FillMasivo(dtEntradaPLU, sqlCampos, "Documentos_Lineas", sqlCondi, "PLU", False, True, sqlOrden)
 
          For Each drMovPlus In dtEntradaPLU.Select
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drMovPlus("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drMovPlus("Terminal"))
             lsNomArti = ArticuloMantenimiento.yfu(drMovPlus("PLU"))
             ' Rows are ordered by terminal, then PLU. For example, (1,10), (1,11), (2,10) give
             ' three group numbers, because PLU 10 on terminal 2 is not consecutive with terminal
@@ -190,7 +190,7 @@ Partial Class SalesReports
          tAnul.FillMasivo(dtAnulasTito, sqlCampos, "Anulaciones", sqlCondi, "Terminal", False, True, sqlOrden)
          ndxTipoMov += 1
          For Each drAnulasTito In dtAnulasTito.Select
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drAnulasTito("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drAnulasTito("Terminal"))
             ndxLinTerum += 1
             Dita.aqje(ndxTerminal, ndxLinTerum, "ANULACIONES CON EMISIÓN DE COMPROBANTE", drAnulasTito("Uni"), drAnulasTito("Total"), 0, ndxTipoMov, 5)
          Next
@@ -204,7 +204,7 @@ Partial Class SalesReports
          ndxTipoMov += 1
 
          For Each drAnulasNoTito In dtAnulasNoTito.Select
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drAnulasNoTito("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drAnulasNoTito("Terminal"))
             ndxLinTerum += 1
             Dita.aqje(ndxTerminal, ndxLinTerum, "ANULACIONES SIN EMISIÓN DE COMPROBANTE", drAnulasNoTito("Uni"), drAnulasNoTito("Total"), 0, ndxTipoMov, 6)
          Next
@@ -217,7 +217,7 @@ Partial Class SalesReports
          tOPerInvi.FillMasivo(dtOPERINVI, sqlCampos, "Documentos_Lineas", sqlCondi, "Terminal", False, True, sqlOrden)
          ndxTipoMov += 1
          For Each drOPERINVI In dtOPERINVI.Select
-            ndxTerminal = TerminalMaintenanceValidator.akdy(drOPERINVI("Terminal"))
+            ndxTerminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(drOPERINVI("Terminal"))
             ndxLinTerum += 1
             Dita.aqje(ndxTerminal, ndxLinTerum, "INVITACIONES", drOPERINVI("Uni"), drOPERINVI("Total"), 0, ndxTipoMov, 7)
          Next

@@ -259,13 +259,13 @@ Partial Public Class SalesReports
                     ' For "L", perio0 is the akdy result for the terminal and is the grouping key.
                     ' For "T", the key is the terminal itself.
                     If asan = "L" Then
-                        perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
+                        perio0 = TerminalMaintenanceValidator.ObtenerCodigoLocal(tics(llin))
                         perio1 = LocalNameResolver.aipq(perio0)
                         perio2 = tics(llin)
-                        perio3 = TerminalMaintenanceValidator.akeb(perio2)
+                        perio3 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(perio2)
                     Else
                         perio0 = tics(llin)
-                        perio1 = TerminalMaintenanceValidator.akeb(perio0)
+                        perio1 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(perio0)
                         perio2 = 0
                         perio3 = ""
                     End If
@@ -343,13 +343,13 @@ Partial Public Class SalesReports
                     End If
 
                     If asan = "L" Then
-                        perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
+                        perio0 = TerminalMaintenanceValidator.ObtenerCodigoLocal(tics(llin))
                         perio1 = LocalNameResolver.aipq(perio0)
                         perio2 = tics(llin)
-                        perio3 = TerminalMaintenanceValidator.akeb(perio2)
+                        perio3 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(perio2)
                     Else
                         perio0 = tics(llin)
-                        perio1 = TerminalMaintenanceValidator.akeb(perio0)
+                        perio1 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(perio0)
                         perio2 = 0
                         perio3 = ""
                     End If
@@ -425,13 +425,13 @@ Partial Public Class SalesReports
                     End If
 
                     If asan = "L" Then
-                        perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
+                        perio0 = TerminalMaintenanceValidator.ObtenerCodigoLocal(tics(llin))
                         perio1 = LocalNameResolver.aipq(perio0)
                         perio2 = tics(llin)
-                        perio3 = TerminalMaintenanceValidator.akeb(perio2)
+                        perio3 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(perio2)
                     Else
                         perio0 = tics(llin)
-                        perio1 = TerminalMaintenanceValidator.akeb(perio0)
+                        perio1 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(perio0)
                     End If
 
                     If asan = "L" Then

@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
             End If
 
             If Numerar Then
-                Terminal = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                Terminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 obje.EscribirTexto(Traduc(5897) & CStr(Terminal))
             End If
 
@@ -104,7 +104,7 @@ Partial Public Class SalesReports3
                 If TerminalAnt = 0 Then
                     obje.EscribirTexto(Vt.Ralla)
                     Cadena = CapaUtil.zFormatStr.sDecimal(dw2.Terminal, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.akeb(dw2.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.ObtenerDescripcionTerminal(dw2.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
                     obje.EscribirTexto(Traduc(4265) & "              " & Traduc(6204) & " " & Traduc(6207) & "  " & Traduc(3777).ToUpper & " " & Traduc(6217))
@@ -125,7 +125,7 @@ Partial Public Class SalesReports3
                     obje.EscribirTexto(" ")
                     obje.EscribirTexto(Vt.Ralla)
                     Cadena = CapaUtil.zFormatStr.sDecimal(dw2.Terminal, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.akeb(dw2.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.ObtenerDescripcionTerminal(dw2.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
                     obje.EscribirTexto(Traduc(4265) & "              " & Traduc(6204) & " " & Traduc(6207) & "  " & Traduc(6220))
@@ -173,7 +173,7 @@ Partial Public Class SalesReports3
                 If TerminalAnt = 0 Then
                     obje.EscribirTexto(Vt.Ralla)
                     Cadena = CapaUtil.zFormatStr.sDecimal(dw4.Terminal, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.akeb(dw4.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.ObtenerDescripcionTerminal(dw4.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
                     obje.EscribirTexto("FECHA         IMPORTE")
@@ -192,7 +192,7 @@ Partial Public Class SalesReports3
                     obje.EscribirTexto(" ")
                     obje.EscribirTexto(Vt.Ralla)
                     Cadena = CapaUtil.zFormatStr.sDecimal(dw4.Terminal, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.akeb(dw4.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.ObtenerDescripcionTerminal(dw4.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
                     obje.EscribirTexto("FECHA      IMPORTE")
@@ -269,7 +269,7 @@ Partial Public Class SalesReports3
 
             If CStr(ParametroSQL("OpcionListar")) = "'L'" Then
 
-                Dim Cadena1 As String = TerminalMaintenanceValidator.akcu(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
+                Dim Cadena1 As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
 
                 ' An empty terminal list would leave invalid SQL. Terminal = 0 keeps the filter
                 ' valid and selects only terminal 0.

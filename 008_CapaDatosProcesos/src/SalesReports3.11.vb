@@ -83,7 +83,7 @@ Partial Public Class SalesReports3
             ' Printed only when the numbering flag is set. The value is derived from the initial
             ' terminal.
             If HayQueNumerar Then
-                TerminalTratado = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                TerminalTratado = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 im.EscribirTexto(Traduc(5897) & TerminalTratado)
             End If
 

@@ -34,7 +34,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim terminalFilter As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Menus.")
+                Dim terminalFilter As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Menus.")
 
                 ' An empty list from the builder would leave "AND () AND" in the SQL, so it is
                 ' swapped for a single condition on terminal 0.
@@ -153,7 +153,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim terminalFilter As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim terminalFilter As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
                 If terminalFilter.Trim = "()" Then terminalFilter = " (Documentos_Lineas.Terminal = 0) "
 

@@ -131,7 +131,7 @@ Partial Public Class SalesReports3
                 Impresion.EscribirTexto(DescripcionTerminal)
                 If MostrarHoraListado Then Impresion.EscribirTexto(String.Concat(Traduc(5896), Date.Now.ToLongTimeString))
                 If HayQueNumerarTerminales = True Then
-                    NumCorTerminal = TerminalMaintenanceValidator.NumeroCorrelativoTerminal(CDec(Parametro("TerminalInicial")))
+                    NumCorTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))
                 End If
                 If HayQueNumerarTurnos = True Then

@@ -27,7 +27,7 @@ Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim Wherexload As String = TerminalMaintenanceValidator.BuildLocalFilter(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim Wherexload As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty store filter would leave "AND () AND" in the clause, so it is replaced
                 ' with a filter on terminal 0. The replacement keeps the leading and trailing
                 ' spaces that the concatenation relies on.
@@ -87,8 +87,8 @@ Public Class SalesReports3
                 ' DesTer must use the same key mapping as TermRup below, or the break would fire
                 ' on every row.
                 If ParametroSQL("OpcionListar") = "'T'" Then DesTer = currentRow.Terminal
-                If ParametroSQL("OpcionListar") = "'L'" Then DesTer = TerminalMaintenanceValidator.GetTerminalLocal(currentRow.Terminal)
-                If ParametroSQL("OpcionListar") = "'G'" Then DesTer = TerminalMaintenanceValidator.GetTerminalGroup(currentRow.Terminal)
+                If ParametroSQL("OpcionListar") = "'L'" Then DesTer = TerminalMaintenanceValidator.ObtenerCodigoLocal(currentRow.Terminal)
+                If ParametroSQL("OpcionListar") = "'G'" Then DesTer = TerminalMaintenanceValidator.ObtenerGrupoTerminal(currentRow.Terminal)
                 ' Control break on day or on the terminal/store/group key. The 1500 date and a
                 ' zero key mean no row has been read yet, so the first row never flushes.
                 If ((FechaRup > CDate("01/01/1500")) And (currentRow.Fecha <> FechaRup)) Or
@@ -128,7 +128,7 @@ Public Class SalesReports3
                     Next
                     If ExisteReg = False Then
                         Linea = Linea + 1
-                        If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.GetTerminalName(TermRup)
+                        If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TermRup)
                         If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.GetLocalName(TermRup)
                         If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.BuildGroup(TermRup)
                         ' Returns are folded into sales only when a line is first created, not
@@ -186,8 +186,8 @@ Public Class SalesReports3
                 ' The break key is recorded after the row is accumulated, so the next row is
                 ' compared against this one.
                 If ParametroSQL("OpcionListar") = "'T'" Then TermRup = currentRow.Terminal
-                If ParametroSQL("OpcionListar") = "'L'" Then TermRup = TerminalMaintenanceValidator.GetTerminalLocal(currentRow.Terminal)
-                If ParametroSQL("OpcionListar") = "'G'" Then TermRup = TerminalMaintenanceValidator.GetTerminalGroup(currentRow.Terminal)
+                If ParametroSQL("OpcionListar") = "'L'" Then TermRup = TerminalMaintenanceValidator.ObtenerCodigoLocal(currentRow.Terminal)
+                If ParametroSQL("OpcionListar") = "'G'" Then TermRup = TerminalMaintenanceValidator.ObtenerGrupoTerminal(currentRow.Terminal)
             Next
             ' The last key is never followed by a break, so it is flushed here. The sentinel check
             ' skips this when the query returned no rows.
@@ -218,7 +218,7 @@ Public Class SalesReports3
                 Next
                 If ExisteReg = False Then
                     Linea = Linea + 1
-                    If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.GetTerminalName(TermRup)
+                    If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TermRup)
                     If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.GetLocalName(TermRup)
                     If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.BuildGroup(TermRup)
                     If AppConfiguration.AddReturnsToSales() = True Then

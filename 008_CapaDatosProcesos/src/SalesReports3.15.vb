@@ -92,7 +92,7 @@ Partial Public Class SalesReports3
             If HayQueNumerar Then
                 ' The previous numbering is read for the initial terminal only, even when a range
                 ' is listed.
-                NumeracionAnterior = TerminalMaintenanceValidator.Numeracion_Anterior(CDec(Parametro("TerminalInicial")))
+                NumeracionAnterior = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 zImp.EscribirTexto(Traduc(5897) & CStr(NumeracionAnterior))
             End If
             '
@@ -149,7 +149,7 @@ Partial Public Class SalesReports3
                     ' If no option matches, Terminal_Anterior keeps the previous group's
                     ' description.
                     If CStr(ParametroSQL("OpcionListar")) = "'T'" Then
-                        Terminal_Anterior = TerminalMaintenanceValidator.DescripcionTerminal(CDec(Terminal.NumericoInt5))
+                        Terminal_Anterior = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(Terminal.NumericoInt5))
                     End If
                     If CStr(ParametroSQL("OpcionListar")) = "'L'" Then
                         Terminal_Anterior = LocalNameResolver.DescripcionLocal(CDec(Terminal.NumericoInt5))

@@ -34,7 +34,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim Condicion As String = TerminalMaintenanceValidator.Carga_terminal(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim Condicion As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' The condition is joined without spaces ("AND" & Condicion & "AND"), so it must
                 ' start and end with a space. An empty "()" would break the SQL, so it is replaced
                 ' to keep the filter valid.
@@ -81,7 +81,7 @@ Partial Public Class SalesReports3
             ' together or it will appear twice. A zero terminal counts as no terminal seen yet.
             For Each drCabecera In dtDocIva.Rows
                 If drCabecera.Terminal <> v_TerminalActual And v_TerminalActual > 0 Then
-                    Terminal = TerminalMaintenanceValidator.Carga_terminal_Simple(v_TerminalActual)
+                    Terminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(v_TerminalActual)
                     For i = 0 To 99
                         ' A rate whose bases net to zero, for example a sale cancelled by a
                         ' return, is left out of the summary.
@@ -206,7 +206,7 @@ Partial Public Class SalesReports3
             ' This flushes the last terminal, which the loop never reaches. It is skipped when no
             ' rows were read.
             If v_TerminalActual > 0 Then
-                Terminal = TerminalMaintenanceValidator.Carga_terminal_Simple(v_TerminalActual)
+                Terminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(v_TerminalActual)
                 For i = 0 To 99
                     If v_Base(i) <> 0 Then
                         v_PosicionT = v_PosicionT + 1

@@ -41,7 +41,7 @@ Partial Public Class SalesReports3
 
             If Me.ParametroSQL("OpcionListar") = "'L'" Then
                 Dim sTerminales As String
-                sTerminales = TerminalMaintenanceValidator.WhereListaTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
+                sTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
 
                 ' An empty list comes back as "()", which would not parse as SQL. It is swapped
                 ' for a condition on terminal 0.

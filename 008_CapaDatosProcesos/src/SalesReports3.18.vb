@@ -112,7 +112,7 @@ Partial Public Class SalesReports3
                 If HayQueNumerar Then
                     ' The number comes from the TerminalInicial parameter, not from the terminal
                     ' being printed. Every terminal on the listing gets the same number.
-                    NumTerm = TerminalMaintenanceValidator.TerminalPtoVenta(CDec(Parametro("TerminalInicial")))
+                    NumTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                     Call aImpresion.EscribirTexto(Traduc(5897) & CStr(NumTerm))
                 End If
 

@@ -99,7 +99,7 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString())
                 xImpresoraGeneral.EscribirTexto(Traduc(4270) & Terminales(Idx))
 
-                InterL = TerminalMaintenanceValidator.akeb(Terminales(Idx))
+                InterL = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Terminales(Idx))
                 xImpresoraGeneral.EscribirTexto(InterL)
 
                 If aaya Then
@@ -109,7 +109,7 @@ Partial Public Class SalesReports3
                 If HayQueNumerar Then
                     ' Every section gets the number derived from TerminalInicial, not from the
                     ' terminal being printed.
-                    Numero = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                    Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 
                     xImpresoraGeneral.EscribirTexto(Traduc(5897) & Numero)
                 End If

@@ -74,7 +74,7 @@ Partial Public Class SalesReports3
 
       If ParametroSQL("OpcionListar") = "'L'" Then
 
-        Dim LasCajas As String = TerminalMaintenanceValidator.FiltroCajas(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+        Dim LasCajas As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
         ' An empty till list "()" is replaced by a condition on terminal 0. The replacement keeps
         ' a leading and trailing space because the concatenation below puts "AND" directly on both

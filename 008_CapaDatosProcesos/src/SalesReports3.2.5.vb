@@ -25,7 +25,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim Filtro_Terminales As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), Tabla)
+                Dim Filtro_Terminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), Tabla)
                 ' An empty list "()" is replaced by a terminal 0 condition with the same prefix,
                 ' keeping the clause valid.
                 If Filtro_Terminales.Trim = "()" Then

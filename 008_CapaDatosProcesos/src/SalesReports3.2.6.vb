@@ -94,7 +94,7 @@ Partial Public Class SalesReports3
 
             If HayQueNumerar = True Then
                 ' The number is derived from the initial terminal only.
-                NumeroTerminal = TerminalMaintenanceValidator.CalcularNumeroDeTpv(CDec(Parametro("TerminalInicial")))
+                NumeroTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(5897) & NumeroTerminal)
             End If
 

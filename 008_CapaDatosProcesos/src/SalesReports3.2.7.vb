@@ -72,7 +72,7 @@ Partial Public Class SalesReports3
             If NumerarTickets Then
                 ' The listing number is taken for the initial terminal only, even when a range is
                 ' printed.
-                NumeroListado = TerminalMaintenanceValidator.NumerarListado(CDec(Parametro("TerminalInicial")))
+                NumeroListado = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(NumeroListado))
             End If
 
@@ -117,7 +117,7 @@ Partial Public Class SalesReports3
             Cadena9 = ""
             For aDo As Integer = 0 To Puntero
                 'Seccion(1)
-                Cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.DescripcionTerminal(aValores(aDo)), 40, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                Cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.ObtenerDescripcionTerminal(aValores(aDo)), 40, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 Cadena3 = CapaUtil.zFormatStr.sDecimal(aValores(aDo), CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Impresora.EscribirTexto(Cadena3 & " " & Cadena1)
 

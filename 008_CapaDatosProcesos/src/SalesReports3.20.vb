@@ -30,7 +30,7 @@ Partial Public Class SalesReports3
             ' Filtramos Por Listado de Terminales
             '===============================================
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim cListadoTerminales = TerminalMaintenanceValidator.cTablasListadoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim cListadoTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty list would leave the WHERE invalid, so it is replaced by a condition on
                 ' terminal 0.
                 If cListadoTerminales.Trim = "()" Then cListadoTerminales = " (Terminal = 0) "

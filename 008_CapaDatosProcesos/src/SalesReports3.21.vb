@@ -516,7 +516,7 @@ Partial Public Class SalesReports3
 			If aaya Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 			' The main device number is looked up and printed only when numbering is requested.
 			If numerar Then
-				nDispositivoPPal = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+				nDispositivoPPal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 				impresion.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(nDispositivoPPal))
 			End If
 

@@ -18,7 +18,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim filtro As String = TerminalMaintenanceValidator.Filtro_EntreLocales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim filtro As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 ' A range that matches no site yields an empty "()", which cannot stand in the
                 ' WHERE clause. It is replaced with a terminal-0 condition so the query stays
                 ' well-formed.
@@ -196,7 +196,7 @@ Partial Public Class SalesReports3
 
             If iImpNumEmpNum Then
                 ' Only the initial terminal's series is printed, even when a range is listed.
-                iRetNum = TerminalMaintenanceValidator.Serie(Parametro("TerminalInicial"))
+                iRetNum = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                 Imp.EscribirTexto(Traduc(5897) & iRetNum.ToString)
 
             End If

@@ -69,7 +69,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim zWhereTerminales As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")  'TERMINALES
+                Dim zWhereTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")  'TERMINALES
                 ' An empty terminal selection comes back as "()", which is not a valid condition.
                 ' It is replaced so the WHERE clause still parses and only matches terminal 0.
                 If zWhereTerminales.Trim = "()" Then

@@ -111,7 +111,7 @@ Partial Public Class SalesReports3
 
                 ' The number is read for the initial terminal only, even when a range of terminals
                 ' is listed.
-                DialAct = TerminalMaintenanceValidator.GetNumDiarioAct(Parametro("TerminalInicial"))
+                DialAct = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
 
                 Report.EscribirTexto(Traduc(5897) & CStr(DialAct))
 

@@ -76,7 +76,7 @@ Partial Public Class SalesReports3
 
             If HayQueNumerar Then
                 ' The printed terminal number is worked out from the initial terminal only.
-                Terminal = TerminalMaintenanceValidator.CalcularNumeroTerminal(Parametro("TerminalInicial"))
+                Terminal = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                 Documento.EscribirTexto(Traduc(5897) & CStr(Terminal))
             End If
 
@@ -231,7 +231,7 @@ Partial Public Class SalesReports3
             End If
 
             If HayQueNumerar Then
-                Terminal = TerminalMaintenanceValidator.CalcularNumeroTerminal(Parametro("TerminalInicial"))
+                Terminal = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                 Documento.EscribirTexto(Traduc(5897) & CStr(Terminal))
             End If
 

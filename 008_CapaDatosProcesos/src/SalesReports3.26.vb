@@ -94,7 +94,7 @@ Partial Public Class SalesReports3
             'Numeracion
             If bHayQueNumerar Then
                 ' The counter is taken for the first terminal of the range only.
-                iNumeracionDos = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                iNumeracionDos = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(iNumeracionDos))
             End If
 

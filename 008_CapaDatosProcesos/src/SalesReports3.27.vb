@@ -80,7 +80,7 @@ Partial Public Class SalesReports3
             If sEsImprimir Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             If blnNumerar Then
-                Operaciones = TerminalMaintenanceValidator.obten_TerminalPru(CDec(Parametro("TerminalInicial")))
+                Operaciones = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 ListadoImpresion.EscribirTexto(Traduc(5897) & Operaciones)
             End If
             ListadoImpresion.EscribirTexto(vt.Ralla)
@@ -171,7 +171,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim StrLista As String = TerminalMaintenanceValidator.Lista_Terms(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim StrLista As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty list would leave "()" inside the WHERE clause. It is replaced with a
                 ' valid condition instead.
                 If StrLista.Trim = "()" Then StrLista = " (Terminal = 0) "
@@ -335,7 +335,7 @@ Partial Public Class SalesReports3
             If sEsImprimir Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             If blnNumerar Then
-                Operaciones = TerminalMaintenanceValidator.obten_TerminalPru(CDec(Parametro("TerminalInicial")))
+                Operaciones = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 ListadoImpresion.EscribirTexto(Traduc(5897) & Operaciones)
             End If
             ListadoImpresion.EscribirTexto(vt.Ralla)

@@ -30,7 +30,7 @@ Partial Public Class SalesReports3
 
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim Lista As String = TerminalMaintenanceValidator.TerminalesDeLista(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim Lista As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty list "()" would make the filter invalid, so it becomes "Terminal = 0",
                 ' which matches only terminal 0.
                 If Lista.Trim = "()" Then Lista = " (Terminal = 0) "

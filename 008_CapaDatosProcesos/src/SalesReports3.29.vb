@@ -115,7 +115,7 @@ Partial Public Class SalesReports3
 
                 'Si marca la opcion de numerar deberemos de hallar aquí cual es el numero de inicio del primer tiket
                 If HayQueNumerar Then
-                    Numeroini = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                    Numeroini = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                     impresion.EscribirTexto(Traduc(5897) & Numeroini)
                 End If
                 If HayQueNumerarDos Then
@@ -184,7 +184,7 @@ Partial Public Class SalesReports3
                             impresion.EscribirTexto(sTxt)
 
                             'Linea de resumen general de cada terminal
-                            Numeroserie = TerminalMaintenanceValidator.akeb(ArrayTerminales(IT1))
+                            Numeroserie = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ArrayTerminales(IT1))
                             impresion.EscribirTexto(Numeroserie)
 
                             impresion.EscribirTexto(vars.Ralla)
@@ -237,7 +237,7 @@ Partial Public Class SalesReports3
                 End If
 
                 impresion.EscribirTexto(Traduc(6364) & "         " & Traduc(450) & " " & ArrayTerminales(IT1))
-                Numeroserie = TerminalMaintenanceValidator.akeb(ArrayTerminales(IT1))
+                Numeroserie = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ArrayTerminales(IT1))
                 impresion.EscribirTexto(Numeroserie)
 
                 impresion.EscribirTexto(vars.Ralla)
@@ -356,7 +356,7 @@ Partial Public Class SalesReports3
 
             If CStr(ParametroSQL("OpcionListar")) = "'L'" Then
                 Dim terminalesElemLista As String
-                terminalesElemLista = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                terminalesElemLista = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty list would leave "AND () AND" in the filter, which is invalid. Terminal
                 ' = 0 keeps the condition valid.
                 If terminalesElemLista.Trim = "()" Then terminalesElemLista = " (Terminal = 0) "

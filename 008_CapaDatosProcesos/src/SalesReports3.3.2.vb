@@ -91,7 +91,7 @@ Partial Public Class SalesReports3
 
             If HayQueNumerar = True Then
                 ' Only the initial terminal is numbered.
-                NumeroTerminal = TerminalMaintenanceValidator.CalcularNumeroDeTpv(CDec(Parametro("TerminalInicial")))
+                NumeroTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(5897) & NumeroTerminal)
             End If
 

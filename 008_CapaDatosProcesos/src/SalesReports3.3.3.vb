@@ -39,7 +39,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Listado = TerminalMaintenanceValidator.TerminalesLista(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Listado = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty list would leave "()" in the filter, and Terminal = 0 keeps the clause
                 ' well-formed. The concatenation needs the list to carry leading and trailing
                 ' blanks, as this replacement does.
@@ -168,10 +168,10 @@ Partial Public Class SalesReports3
             Dim Descripcion As String
             ' These descriptions feed the DescTermIni and DescTermFin parameters used in the
             ' printed range header.
-            Descripcion = TerminalMaintenanceValidator.DescripcionTerminal(ParametroDec("TerminalInicial"))
+            Descripcion = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
             AsignarParametro("DescTermIni", Descripcion, True)
 
-            Descripcion = TerminalMaintenanceValidator.DescripcionTerminal(ParametroDec("TerminalFinal"))
+            Descripcion = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             AsignarParametro("DescTermFin", Descripcion, True)
 
 

@@ -78,7 +78,7 @@ Partial Public Class SalesReports3
                 printer.EscribirTexto(Traducs.Traducs.Traduc(5896) & System.DateTime.Now.ToLongTimeString())
             End If
             If mustNumber Then
-                terminalNumber = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                terminalNumber = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 printer.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(terminalNumber))
             End If
 
@@ -186,7 +186,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If CStr(ParametroSQL("OpcionListar")) = "'L'" Then
-                Dim terminalFilter As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim terminalFilter As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal condition comes back as "()", which is not a valid condition;
                 ' "(Terminal = 0)" keeps the filter well-formed. The condition is joined to "AND"
                 ' without separators, so it must keep its leading and trailing spaces.

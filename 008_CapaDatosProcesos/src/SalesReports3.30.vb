@@ -28,7 +28,7 @@ Partial Public Class SalesReports3
                 ' The fragment is concatenated with no spaces around it ("AND" & SqlTerminales &
                 ' "AND"), so it must carry its own leading and trailing spaces, as the fallback "
                 ' (Terminal = 0) " does.
-                Dim SqlTerminales As String = TerminalMaintenanceValidator.SqlListaTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim SqlTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty list comes back as "()", which would not be a valid condition.
                 ' Replacing it with Terminal = 0 keeps the query valid.
                 If SqlTerminales.Trim = "()" Then SqlTerminales = " (Terminal = 0) "
@@ -255,7 +255,7 @@ Partial Public Class SalesReports3
                 Zimpresora.EscribirTexto(Traduc(5890) & "   : " & CStr(CDate(Parametro("FechaFinal"))))
                 Zimpresora.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString)
                 Zimpresora.EscribirTexto(Traduc(4270) & CStr(ListaTerminales(j)))
-                Descriptiva = TerminalMaintenanceValidator.DescripcionTerminal(ListaTerminales(j))
+                Descriptiva = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ListaTerminales(j))
                 Zimpresora.EscribirTexto(Descriptiva)
                 If MostrarHoraImpresion Then
                     Zimpresora.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
@@ -263,7 +263,7 @@ Partial Public Class SalesReports3
                 ' The number comes from the TerminalInicial parameter, not ListaTerminales(j), so
                 ' every terminal page shows the same value.
                 If HayQueNumerar Then
-                    NumTerminal = TerminalMaintenanceValidator.NumeroTerminal(CDec(Parametro("TerminalInicial")))
+                    NumTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                     Zimpresora.EscribirTexto(Traduc(5897) & CStr(NumTerminal))
                 End If
                 Zimpresora.EscribirTexto(VarTrabajo.Ralla)
@@ -409,7 +409,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim SqlTerminales As String = TerminalMaintenanceValidator.SqlListaTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim SqlTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' This is the same empty-list fallback as in VatTerminalListing. It keeps the
                 ' spacing the concatenation below depends on.
                 If SqlTerminales.Trim = "()" Then SqlTerminales = " (Terminal = 0) "

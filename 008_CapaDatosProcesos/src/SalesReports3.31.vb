@@ -76,14 +76,14 @@ Partial Public Class SalesReports3
             pImpreso.EscribirTexto(StrTit1)
 
             'Hay que buscar ltienda y lcaja por si tienen caracteres especiales.
-            Dim mStrResultado As String = TerminalMaintenanceValidator.GetTerminalDescription(CDec(Parametro("TerminalInicial")))
+            Dim mStrResultado As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(Parametro("TerminalInicial")))
             pImpreso.EscribirTexto(mStrResultado)
 
             StrTit1 = Traduc(4270) & CStr(CDec(Parametro("TerminalFinal")))
             pImpreso.EscribirTexto(StrTit1)
 
             'Hay que buscar ltienda y lcaja por si tienen caracteres especiales.
-            Dim mStrResultado2 As String = TerminalMaintenanceValidator.GetTerminalDescription(CDec(Parametro("TerminalFinal")))
+            Dim mStrResultado2 As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(Parametro("TerminalFinal")))
             pImpreso.EscribirTexto(mStrResultado2)
 
             If PrintTime Then
@@ -92,7 +92,7 @@ Partial Public Class SalesReports3
 
             If lbolHayQueNumerar Then
 
-                lintSoloNumerarTicketsDeTerminalInicial = TerminalMaintenanceValidator.GetTicketCounter(CDec(Parametro("TerminalInicial")))
+                lintSoloNumerarTicketsDeTerminalInicial = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 
                 pImpreso.EscribirTexto(Traduc(5897) & CStr(lintSoloNumerarTicketsDeTerminalInicial))
 
@@ -255,7 +255,7 @@ Partial Public Class SalesReports3
 
                 ' In this option the terminal range becomes the list filter built by
                 ' GetTerminalFilter rather than a plain range.
-                mStrNumerosTerm = TerminalMaintenanceValidator.GetTerminalFilter(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                mStrNumerosTerm = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
                 ' An empty list "()" would leave the WHERE unusable, so it is replaced by a
                 ' condition on terminal 0. The replacement ends in a space because the next
@@ -303,7 +303,7 @@ Partial Public Class SalesReports3
                     For i = 0 To Rows.Length - 1 Step 1
                         mStrNombreFiscal = CType(Rows(i), DsClientes.ClientesRow).Nombre_Fiscal
                     Next
-                    mStrNumerosTerm = TerminalMaintenanceValidator.GetTerminalDescription(dr.Terminal)
+                    mStrNumerosTerm = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(dr.Terminal)
                     Dim mStrNombreEmpleado As String
 
                     mStrNombreEmpleado = EmployeeMaintenance.CompanyNameResolver(SBDr.Empleado)

@@ -50,7 +50,7 @@ Partial Public Class SalesReports3
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
                 Dim mTerminales As String
-                mTerminales = TerminalMaintenanceValidator.mClTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                mTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 ' An empty terminal list would leave "()" in the WHERE and break the SQL; Terminal
                 ' = 0 keeps the statement valid.
                 If mTerminales.Trim = "()" Then
@@ -471,7 +471,7 @@ Partial Public Class SalesReports3
             End If
             If hayQueNumerar Then
                 ' The starting number is looked up for TerminalInicial only.
-                hLin = TerminalMaintenanceValidator.mNumeroInicial(CDec(Parametro("TerminalInicial")))
+                hLin = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 kzPrinter.EscribirTexto(Traducs.Traducs.Traduc(5897) & hLin)
             End If
 

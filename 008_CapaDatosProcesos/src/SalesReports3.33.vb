@@ -89,7 +89,7 @@ Partial Public Class SalesReports3
             If HayQueNumerar = True Then
                 ' The note count is taken for the initial terminal only, even when a range is
                 ' listed.
-                NumeroNotas = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                NumeroNotas = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 Impresion.EscribirTexto(Traduc(5897) & NumeroNotas)
             End If
             Impresion.EscribirTexto(VariablesTrabajo.Ralla)
@@ -206,7 +206,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim mStrterm As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim mStrterm As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 ' An empty terminal list would leave "()" in the WHERE clause. It is replaced with
                 ' a terminal-0 condition so the query stays valid.
                 If mStrterm.Trim = "()" Then mStrterm = " (Documentos_Lineas.Terminal = 0) "

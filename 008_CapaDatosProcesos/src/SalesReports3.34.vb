@@ -101,7 +101,7 @@ Partial Public Class SalesReports3
       ' selected.
       If bNumerado Then
 
-        MiTerminal = TerminalMaintenanceValidator.ObtenerNumeroTerminal(CDec(Parametro("TerminalInicial")))
+        MiTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
         impresion.EscribirTexto(Traduc(5897) & CStr(MiTerminal))
 
       End If

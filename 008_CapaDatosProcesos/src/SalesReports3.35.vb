@@ -93,7 +93,7 @@ Partial Public Class SalesReports3
 
             If NumeraArqueos Then
                 ' The reconciliation type is looked up from the initial terminal only.
-                TipoArqueo = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                TipoArqueo = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 impresion.EscribirTexto(Traducs.Traducs.Traduc(5897) & TipoArqueo)
             End If
 
@@ -259,7 +259,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'L'" Then
 
-                Dim param As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim param As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal list comes back as "()", which would not be a valid condition,
                 ' so Terminal = 0 takes its place. Its outer spaces are needed because the text
                 ' around it has none.

@@ -25,7 +25,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim Filtro_Terminales As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim Filtro_Terminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty list "()" would make the filter invalid, so it is replaced by a
                 ' terminal 0 condition.
                 If Filtro_Terminales.Trim = "()" Then

@@ -92,7 +92,7 @@ Partial Public Class SalesReports3
 
             If Num Then
                 ' Only the initial terminal is converted and printed, even when a range is listed.
-                sTerm = TerminalMaintenanceValidator.NumeroTerminal(CDec(Parametro("TerminalInicial")))
+                sTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 iRep.EscribirTexto(Traducs.Traduc(5897) & CStr(sTerm))
             End If
 
@@ -236,7 +236,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'L'" Then
 
                 Dim RgoTerm As String = ""
-                RgoTerm = TerminalMaintenanceValidator.FiltroLote(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                RgoTerm = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
                 ' An empty filter "()" would leave the WHERE invalid, so only terminal 0 is
                 ' selected instead.

@@ -93,7 +93,7 @@ Public Class SalesReports3
             End If
 
             If HayQueNumerar = True Then
-                NumTerminal = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                NumTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 ImpGral.EscribirTexto(Traduc(5897) & CStr(NumTerminal))
             End If
 
@@ -246,7 +246,7 @@ Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'L'" Then
                 Dim Listado_Terminales As String
 
-                Listado_Terminales = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Listado_Terminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal list comes back as "()". It is replaced by a clause that keeps
                 ' the WHERE text valid. The leading and trailing spaces are needed because the
                 ' clause is joined directly to "AND" on both sides.
@@ -333,10 +333,10 @@ Public Class SalesReports3
                     aa_Terminal = Linea.Terminal
                 End If
                 If ParametroSQL("OpcionListar") = "'L'" Then
-                    aa_Terminal = TerminalMaintenanceValidator.akdy(Linea.Terminal)
+                    aa_Terminal = TerminalMaintenanceValidator.ObtenerCodigoLocal(Linea.Terminal)
                 End If
                 If ParametroSQL("OpcionListar") = "'G'" Then
-                    aa_Terminal = TerminalMaintenanceValidator.akdz(Linea.Terminal)
+                    aa_Terminal = TerminalMaintenanceValidator.ObtenerGrupoTerminal(Linea.Terminal)
                 End If
 
                 ' VB evaluates And before Or, so a group ends when a real day was already seen and
@@ -359,7 +359,7 @@ Public Class SalesReports3
                     If Not Ok Then
                         aa_LinIni = aa_LinIni + 1
                         If ParametroSQL("OpcionListar") = "'T'" Then
-                            aa_TerAnt = TerminalMaintenanceValidator.akeb(aa_TotAnt)
+                            aa_TerAnt = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(aa_TotAnt)
                         End If
                         If ParametroSQL("OpcionListar") = "'L'" Then
                             aa_TerAnt = LocalNameResolver.aipq(aa_TotAnt)
@@ -406,10 +406,10 @@ Public Class SalesReports3
                     aa_TotAnt = Linea.Terminal
                 End If
                 If ParametroSQL("OpcionListar") = "'L'" Then
-                    aa_TotAnt = TerminalMaintenanceValidator.akdy(Linea.Terminal)
+                    aa_TotAnt = TerminalMaintenanceValidator.ObtenerCodigoLocal(Linea.Terminal)
                 End If
                 If ParametroSQL("OpcionListar") = "'G'" Then
-                    aa_TotAnt = TerminalMaintenanceValidator.akdz(Linea.Terminal)
+                    aa_TotAnt = TerminalMaintenanceValidator.ObtenerGrupoTerminal(Linea.Terminal)
                 End If
             Next
             ' The last group is only stored here, because groups are stored only when the next row
@@ -428,7 +428,7 @@ Public Class SalesReports3
                 If Not Ok Then
                     aa_LinIni = aa_LinIni + 1
                     If ParametroSQL("OpcionListar") = "'T'" Then
-                        aa_TerAnt = TerminalMaintenanceValidator.akeb(aa_TotAnt)
+                        aa_TerAnt = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(aa_TotAnt)
                     End If
                     If ParametroSQL("OpcionListar") = "'L'" Then
                         aa_TerAnt = LocalNameResolver.aipq(aa_TotAnt)

@@ -99,7 +99,7 @@ Partial Class SalesReports3
 
             If Numerar Then
                 ' The numbering is taken from the initial terminal only.
-                Numero = TerminalMaintenanceValidator.Terminal_AjustarNumeracion(CDec(Parametro("TerminalInicial")))
+                Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 I.EscribirTexto(Traduc(5897) & Numero)
             End If
 
@@ -144,7 +144,7 @@ Partial Class SalesReports3
                         I.EscribirTexto(StTerminal & " " & StOperador & " " & StNumEst)
                     End If
                     If ParametroSQL("OpcionListar") = "'T'" Then
-                        StDescripcion = TerminalMaintenanceValidator.Terminal_NumeroYestado(R.NumericoInt5)
+                        StDescripcion = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(R.NumericoInt5)
                     End If
                     If ParametroSQL("OpcionListar") = "'L'" Then
                         StDescripcion = LocalNameResolver.DtDatosVarios_NumeroYestado(R.NumericoInt5)
@@ -280,7 +280,7 @@ Partial Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim StWh As String = TerminalMaintenanceValidator.DtDatosVarios_DtTerminalesSelect(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim StWh As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty selection "()" becomes Terminal = 0 so the WHERE clause stays well
                 ' formed. The trailing space matters because "AND" is appended with no space
                 ' before it.

@@ -107,7 +107,7 @@ Partial Public Class SalesReports3
                 Img.EscribirTexto(Traduc(5890) & "   : " & CDate(Me.Parametro("FechaFinal")))
                 Img.EscribirTexto(Traduc(5891) & Me.Parametro("Turno").ToString)
                 Img.EscribirTexto(Traduc(4270) & Array_Terminal(iterminal))
-                Nombre_Terminal = TerminalMaintenanceValidator.NombreTerminal(Array_Terminal(iterminal))
+                Nombre_Terminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Array_Terminal(iterminal))
                 Img.EscribirTexto(Nombre_Terminal)
                 If pbImprimirHora Then
                     Img.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
@@ -116,7 +116,7 @@ Partial Public Class SalesReports3
 
                 ' NUMERACION
                 If Imprimir_Numero_Documento = True Then
-                    Contador_Pagina = TerminalMaintenanceValidator.ContadorTerminal(Me.Parametro("TerminalInicial"))
+                    Contador_Pagina = TerminalMaintenanceValidator.ObtenerNumeroListado(Me.Parametro("TerminalInicial"))
                     Img.EscribirTexto(Traduc(5897) & Contador_Pagina)
                 End If
 

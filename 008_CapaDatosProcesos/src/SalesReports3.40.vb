@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
 
             ' The starting ticket number is printed only when numbering is enabled.
             If HayNum Then
-                hTkIni = TerminalMaintenanceValidator.akdq(Parametro("TerminalInicial"))
+                hTkIni = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                 impresora.EscribirTexto(Traduc(5897) & hTkIni)
             End If
 
@@ -302,7 +302,7 @@ Partial Public Class SalesReports3
 
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                FiltroTerm = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                FiltroTerm = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal list would leave "()" and invalid SQL, so it is replaced with
                 ' a filter that only matches terminal 0.
                 If FiltroTerm.Trim = "()" Then

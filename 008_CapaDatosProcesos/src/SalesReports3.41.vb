@@ -106,7 +106,7 @@ Partial Public Class SalesReports3
             ' Número de terminal:
             If HayQueNumerar = True Then
                 ' Only the initial terminal of the range is used to get the number.
-                NumeroTerminal = TerminalMaintenanceValidator.CalcularNumeroDeTpv(CDec(Parametro("TerminalInicial")))
+                NumeroTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(5897) & NumeroTerminal)
             End If
 

@@ -53,7 +53,7 @@ Partial Public Class SalesReports3
 
             If Me.ParametroSQL("OpcionListar") = "'L'" Then
                 Dim Where1 As String = ""
-                Where1 = TerminalMaintenanceValidator.FiltroTerminalesPOCa(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Where1 = TerminalMaintenanceValidator.FiltroLocalesTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 ' An empty "()" would leave invalid SQL, so it is replaced by a condition on
                 ' terminal 0. The replacement keeps its leading and trailing spaces because the
                 ' "AND" literals it sits between have none.

@@ -43,7 +43,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'L'" Then
 
-                Dim bloq1 As String = TerminalMaintenanceValidator.FiltroTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Packs.")
+                Dim bloq1 As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Packs.")
                 ' An empty list of terminals would leave "()" in the WHERE clause, which is
                 ' invalid SQL. It is replaced by a condition that matches only terminal 0.
                 If bloq1.Trim = "()" Then bloq1 = " (Documentos_Packs.Terminal = 0) "
@@ -185,7 +185,7 @@ Partial Public Class SalesReports3
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
 
-                Dim bloq3 As String = TerminalMaintenanceValidator.FiltroTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim bloq3 As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 If bloq3.Trim = "()" Then bloq3 = " (Documentos_Lineas.Terminal = 0) "
 
                 If ParametroSQL("Turno") = "'T'" Then
@@ -336,7 +336,7 @@ Partial Public Class SalesReports3
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
                 Dim Bloq As String = ""
-                Bloq = TerminalMaintenanceValidator.FiltroTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "dbo.Documentos_Cabecera.")
+                Bloq = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "dbo.Documentos_Cabecera.")
                 ' The fallback matches only terminal 0 and keeps the WHERE clause valid when the
                 ' list is empty. Here the AND keywords carry their own spaces.
                 If Bloq.Trim = "()" Then Bloq = " (Documentos_Cabecera.Terminal = 0) "

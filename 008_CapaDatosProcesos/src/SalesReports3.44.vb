@@ -87,7 +87,7 @@ Partial Public Class SalesReports3
 
             If Numerar Then
                 ' The number printed comes from the initial terminal only.
-                mNumReg = TerminalMaintenanceValidator.TerminalAbreviatura(Parametro("TerminalInicial"))
+                mNumReg = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                 Ipg.EscribirTexto(Traducs.Traducs.Traduc(5897) & mNumReg)
             End If
 

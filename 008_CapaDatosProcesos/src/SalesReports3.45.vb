@@ -49,7 +49,7 @@ Public Class SalesReports3
                 'Si había más de un terminal los separaba por comas y no era correcto.
 
                 Dim xTerminales As String = ""
-                xTerminales = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                xTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal list comes back as "()", which is not a valid condition;
                 ' Terminal = 0 keeps the WHERE clause well formed.
                 If xTerminales.Trim = "()" Then
@@ -322,7 +322,7 @@ Public Class SalesReports3
                 'Si había más de un terminal los separaba por comas y no era correcto.
 
                 Dim xTerminales As String = ""
-                xTerminales = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                xTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If xTerminales.Trim = "()" Then
                     xTerminales = " (Terminal = 0) "
                 End If

@@ -79,7 +79,7 @@ Public Class SalesReports3
 
             'Numero libro
             If EsNum1 = True Then
-                numpri = TerminalMaintenanceValidator.ObtenerNumeroLibro(CDec(Parametro("TerminalInicial")))
+                numpri = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 cli_imp.EscribirTexto(Traduc(5897) & CStr(numpri))
             End If
 
@@ -298,7 +298,7 @@ Public Class SalesReports3
 
             'Numero libro
             If EsNum1 = True Then
-                numpri = TerminalMaintenanceValidator.ObtenerNumeroLibro(CDec(Parametro("TerminalInicial")))
+                numpri = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 cli_imp.EscribirTexto(Traduc(5897) & CStr(numpri))
             End If
 

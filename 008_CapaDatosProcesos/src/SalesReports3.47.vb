@@ -76,7 +76,7 @@ Partial Public Class SalesReports3
 				Impresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 			End If
 			If HayQueNumerar Then
-				Ias = TerminalMaintenanceValidator.sTerminal(CDec(Parametro("TerminalInicial")))
+				Ias = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 				Impresion.EscribirTexto(Traduc(5897) & Ias)
 			End If
 			Impresion.EscribirTexto(Linea.Ralla)

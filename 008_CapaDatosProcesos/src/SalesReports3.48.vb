@@ -94,7 +94,7 @@ Partial Public Class SalesReports3
 
             If bNumerarTickets Then
                 ' The ticket number comes from the initial terminal only.
-                iNumeraTickets = TerminalMaintenanceValidator.akdq(Parametro("TerminalInicial"))
+                iNumeraTickets = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                 impresion.EscribirTexto(Traduc(5897) & CStr(iNumeraTickets))
             End If
 

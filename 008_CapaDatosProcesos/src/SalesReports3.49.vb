@@ -43,7 +43,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim NumeroTer As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim NumeroTer As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal list "()" would be invalid SQL. It is replaced by a condition
                 ' that matches only terminal 0.
                 If NumeroTer.Trim = "()" Then
@@ -244,7 +244,7 @@ Partial Public Class SalesReports3
 
             If HayQueNumerar Then
                 ' The terminal number printed is derived from the initial terminal only.
-                NumeroTer = TerminalMaintenanceValidator.akdq(Parametro("TerminalInicial"))
+                NumeroTer = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                 Impresion.EscribirTexto(Traduc(5897) & CStr(NumeroTer))
             End If
 

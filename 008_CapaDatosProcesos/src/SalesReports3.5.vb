@@ -100,7 +100,7 @@ Partial Public Class SalesReports3
             If HayQueNumerar Then
 
                 ' The terminal number shown is the one for the initial terminal only.
-                TerminalActual = TerminalMaintenanceValidator.GetNumeroTerminal(CDec(Parametro("TerminalInicial")))
+                TerminalActual = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 clsImpresionGeneral.EscribirTexto(Traducs.Traducs.Traduc(5897) & TerminalActual)
             End If
             clsImpresionGeneral.EscribirTexto(VTrabajo.Ralla)
@@ -207,7 +207,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'L'" Then
 
-                strTerminales = TerminalMaintenanceValidator.GenerarStringTerminalesInf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                strTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 ' An empty terminal list would leave "()" in the WHERE clause. It is replaced with
                 ' a single condition so the statement stays valid.
                 If strTerminales.Trim() = "()" Then

@@ -72,7 +72,7 @@ Partial Public Class SalesReports3
             End If
             If HayQueNumerar Then
                 ' The numbering is fetched for TerminalInicial only.
-                Numero = TerminalMaintenanceValidator.ObtenerNumeracion(CType(Parametro("TerminalInicial"), Decimal))
+                Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(CType(Parametro("TerminalInicial"), Decimal))
                 Impress.EscribirTexto(Traduc(5897) & Numero)
             End If
 

@@ -147,7 +147,7 @@ Partial Public Class SalesReports3
 
                     ' The numbering always comes from TerminalInicial, not term(row), so every
                     ' terminal block prints the same number.
-                    NumeraTerm = TerminalMaintenanceValidator.RetSerieImpTerm(CDec(Parametro("TerminalInicial")))
+                    NumeraTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 
                     imp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(NumeraTerm))
 

@@ -406,7 +406,7 @@ Partial Public Class SalesReports3
             Dim numTerm As Integer = 0
             If breq Then
                 ' The terminal number is printed only when HayQueNumerar is set.
-                numTerm = TerminalMaintenanceValidator.GetTerminalNumber(CDec(Me.Parametro("TerminalInicial")))
+                numTerm = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Me.Parametro("TerminalInicial")))
                 impresion.EscribirTexto(Traducs.Traducs.Traduc(5897) & numTerm)
             End If
 

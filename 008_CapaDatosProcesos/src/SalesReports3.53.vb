@@ -73,7 +73,7 @@ Partial Public Class SalesReports3
             If NumerarTickets Then
                 ' The listing number is taken for the initial terminal only, even when a range of
                 ' terminals is printed.
-                NumeroListado = TerminalMaintenanceValidator.NumerarListado(CDec(Parametro("TerminalInicial")))
+                NumeroListado = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(NumeroListado))
             End If
 

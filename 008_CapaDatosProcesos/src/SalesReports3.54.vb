@@ -94,14 +94,14 @@ Partial Public Class SalesReports3
 
                 pImp.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString)
                 pImp.EscribirTexto(Traduc(4270) & CStr(Terminales(I)))
-                ListadoPorTerminal = TerminalMaintenanceValidator.TituloTerminal(Terminales(I))
+                ListadoPorTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Terminales(I))
                 pImp.EscribirTexto(ListadoPorTerminal)
                 If mImprimirHora Then
                     pImp.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If
 
                 If bNumerarAnuladas Then
-                    iNumFactAnuladas = TerminalMaintenanceValidator.NumFacturasAnuladas(CDec(Parametro("TerminalInicial")))
+                    iNumFactAnuladas = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 
                     pImp.EscribirTexto(Traduc(5897) & CStr(iNumFactAnuladas))
 

@@ -41,7 +41,7 @@ Partial Public Class SalesReports3
                 End If
             Case "'L'"
                 Dim vSQLtermi As String = ""
-                vSQLtermi = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                vSQLtermi = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal list falls back to Terminal = 0, so the filter still has a
                 ' condition in front of the following AND.
                 If vSQLtermi.Trim = "()" Then
@@ -115,7 +115,7 @@ Partial Public Class SalesReports3
                     ReDim Preserve vT(i1) : ReDim Preserve vD(i1)
                 End If
                 vT(i1) = vT1
-                vD(i1) = TerminalMaintenanceValidator.akeb(vT1)
+                vD(i1) = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(vT1)
             End If
         Next
 
@@ -665,9 +665,9 @@ Partial Public Class SalesReports3
                 End Select
             End If
         Next
-        Dim Vdesc As String = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalInicial"))
+        Dim Vdesc As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
         AsignarParametro("DescTermIni", Vdesc, True)
-        Vdesc = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalFinal"))
+        Vdesc = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
         AsignarParametro("DescTermFin", Vdesc, True)
 
         AsignarParametro("FP1", vFP1, True)

@@ -45,7 +45,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim ClauseLines As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Terminales")
+                Dim ClauseLines As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Terminales")
                 ' An empty terminal list comes back as "()", which is not a valid condition, so
                 ' Terminal = 0 is put in its place.
                 If ClauseLines.Trim = "()" Then
@@ -307,10 +307,10 @@ Partial Public Class SalesReports3
 
             Dim Descr1 As String
 
-            Descr1 = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalInicial"))
+            Descr1 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalInicial"))
             AsignarParametro("DescTermIni", Descr1)
 
-            Descr1 = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalFinal"))
+            Descr1 = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ParametroDec("TerminalFinal"))
             AsignarParametro("DescTermFin", Descr1)
 
             EnlazarListado(azjo)
@@ -426,7 +426,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(5891) & CType(Parametro("Turno"), Object).ToString)
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(4270) & CType(TerminalesFichero(term), String))
 
-                TxtTerminal = TerminalMaintenanceValidator.akeb(TerminalesFichero(term))
+                TxtTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(TerminalesFichero(term))
                 Imp.EscribirTexto(TxtTerminal)
                 If aaya Then
                     Imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & CType(DateTime.Now, Date).ToLongTimeString)
@@ -437,7 +437,7 @@ Partial Public Class SalesReports3
 
                     ' The For bound above was read once when the loop began, so reusing
                     ' TerminalInicial here does not change how many terminals are printed.
-                    TerminalInicial = TerminalMaintenanceValidator.akdq(CType(Parametro("TerminalInicial"), Decimal))
+                    TerminalInicial = TerminalMaintenanceValidator.ObtenerNumeroListado(CType(Parametro("TerminalInicial"), Decimal))
 
 
                     Imp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CType(TerminalInicial, String))

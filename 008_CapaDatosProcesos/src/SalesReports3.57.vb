@@ -35,7 +35,7 @@ Partial Public Class SalesReports3
             Dim wTerminales As String
             If ParametroSQL("OpcionListar") = "'L'" Then
                 ' Por lista de terminales
-                wTerminales = TerminalMaintenanceValidator.akcu(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
+                wTerminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
                 ' An empty list still leaves a valid WHERE, and that WHERE matches only terminal
                 ' 0. The text is joined with no spaces around AND, so it must carry its own
                 ' leading and trailing spaces, as this fallback does.
@@ -182,9 +182,9 @@ Partial Public Class SalesReports3
 
             ' Both ends of the terminal range get a description parameter. The same variable is
             ' reused for the second one.
-            DescTermIni = TerminalMaintenanceValidator.akeb(Me.ParametroDec("TerminalInicial"))
+            DescTermIni = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Me.ParametroDec("TerminalInicial"))
             Me.AsignarParametro("DescTermIni", DescTermIni, True)
-            DescTermIni = TerminalMaintenanceValidator.akeb(Me.ParametroDec("TerminalFinal"))
+            DescTermIni = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Me.ParametroDec("TerminalFinal"))
             Me.AsignarParametro("DescTermFin", DescTermIni, True)
 
 
@@ -263,7 +263,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(Traduc(4270) & Terminales2(Contaux))
 
                 ' Imprime el nombre del TPV en el listado
-                DescTerminales = TerminalMaintenanceValidator.akeb(Terminales2(Contaux))
+                DescTerminales = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Terminales2(Contaux))
                 Imp.EscribirTexto(DescTerminales)
 
                 If HoraDoc Then Imp.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
@@ -271,7 +271,7 @@ Partial Public Class SalesReports3
                 If PintarN Then
                     ' The number always comes from TerminalInicial, not from this block's
                     ' terminal.
-                    Dim Num As Integer = TerminalMaintenanceValidator.akdq(CDec(Me.Parametro("TerminalInicial")))
+                    Dim Num As Integer = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Me.Parametro("TerminalInicial")))
                     Imp.EscribirTexto(Traduc(5897) & Num) ' Nº de Factura
                 End If
 

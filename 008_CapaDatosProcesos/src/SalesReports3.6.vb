@@ -48,7 +48,7 @@ Partial Public Class SalesReports3
             End If
 
             If (ParametroSQL("OpcionListar") = "'L'") Then
-                Dim FiltroTerminal As String = TerminalMaintenanceValidator.ConstruirFiltroTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim FiltroTerminal As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
                 ' An empty terminal list would leave "AND () AND" in the query. It is replaced so
                 ' the clause stays well formed and restricts to terminal 0.
@@ -382,7 +382,7 @@ Partial Public Class SalesReports3
             If HayQueNumerar Then
                 ' The counter is read for the initial terminal only, even when a range or list is
                 ' printed.
-                Contador = TerminalMaintenanceValidator.ObtenerContador(CDec(Parametro("TerminalInicial")))
+                Contador = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 ImpresionGeneral.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(Contador))
             End If
 

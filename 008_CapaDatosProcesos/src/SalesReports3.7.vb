@@ -84,7 +84,7 @@ Partial Public Class SalesReports3
             If hayQueNumerar = True Then
                 ' The number printed is worked out from the initial terminal, so TerminalInicial
                 ' must convert to Decimal.
-                numero = TerminalMaintenanceValidator.akdq(CDec(Me.Parametro("TerminalInicial")))
+                numero = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Me.Parametro("TerminalInicial")))
                 impresion.EscribirTexto(Traducs.Traducs.Traduc(5897) & numero)
             End If
 

@@ -94,7 +94,7 @@ Partial Public Class SalesReports3
             'Fin cabecera impresión
             If Numera Then
                 ' The terminal number is printed only when HayQueNumerar is set.
-                NumTerminal = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
+                NumTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                 ini.EscribirTexto(Traduc(5897) & NumTerminal)
             End If
 

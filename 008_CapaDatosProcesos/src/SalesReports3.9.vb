@@ -35,7 +35,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim sFiltroTerminales As String = TerminalMaintenanceValidator.ObtenerFiltroTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim sFiltroTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' "()" means no terminal matched. It is replaced by a condition on terminal 0 so
                 ' the WHERE clause stays valid.
                 If sFiltroTerminales.Trim = "()" Then
@@ -109,7 +109,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim sFiltroTerminales As String = TerminalMaintenanceValidator.ObtenerFiltroTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim sFiltroTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If sFiltroTerminales.Trim = "()" Then
                     sFiltroTerminales = " (Terminal = 0) "
                 End If

@@ -82,13 +82,13 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(5890) & "   : " & CDate(Parametro("FechaFinal")))
                 oS.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString)
                 oS.EscribirTexto(Traduc(4270) & CStr(a_Terminales(k)))
-                Cadena = TerminalMaintenanceValidator.akeb(a_Terminales(k))
+                Cadena = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(a_Terminales(k))
                 oS.EscribirTexto(Cadena)
                 If aaya Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
                 If Numerar Then
                     ' The printed terminal number comes from TerminalInicial, so it is the same in
                     ' every block.
-                    TerminalImpresion = TerminalMaintenanceValidator.akdq(Parametro("TerminalInicial"))
+                    TerminalImpresion = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                     oS.EscribirTexto(Traduc(5897) + CStr(TerminalImpresion))
                 End If
                 oS.EscribirTexto(VarTrabajo.Ralla)

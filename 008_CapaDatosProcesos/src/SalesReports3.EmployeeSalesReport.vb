@@ -54,7 +54,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim strSQLLocals As String = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim strSQLLocals As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
                 ' An empty list comes back as "()", which is not a valid condition. Replacing it
                 ' keeps the query valid and matches only terminal 0.
@@ -333,7 +333,7 @@ Partial Public Class SalesReports3
                 xImp.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString())
             End If
             If RepetirNumero Then
-                Terminal = TerminalMaintenanceValidator.akdq(Parametro("TerminalInicial"))
+                Terminal = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                 xImp.EscribirTexto(Traduc(5897) & Terminal)
             End If
             ' Long_Desc is the width left after the 36 fixed characters, for example 80 - 36 = 44.

@@ -29,7 +29,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim sTerminales As String = TerminalMaintenanceValidator.ObtenerFiltroTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim sTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty terminal list would produce "()" and invalid SQL. Swapping in Terminal
                 ' = 0 keeps the statement valid.
                 If sTerminales.Trim = "()" Then sTerminales = " (Terminal = 0) "
@@ -273,7 +273,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim sTerminales As String = TerminalMaintenanceValidator.ObtenerFiltroTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim sTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If sTerminales.Trim = "()" Then sTerminales = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     sWhere = sTerminales & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")
@@ -301,7 +301,7 @@ Partial Public Class SalesReports3
             If bSiG_Detectado_Nubes Then    'COGEMOS LAS DE ARCHIVO
                 Dim oSG As New CashClosing(True, True, True, False)
                 Dim nActualizableNube As Decimal = 0
-                For Each nFila In TerminalMaintenanceValidator.ObtenerPeriodos(ParametroSQL("OpcionListar"), ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"))
+                For Each nFila In TerminalMaintenanceValidator.ObtenerTerminales(ParametroSQL("OpcionListar"), ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"))
                     If nFila > nActualizableNube Then nActualizableNube = nFila
                     oSG.iPeriodoCopiaHastaSeguimiento = nFila
                     If oSG.bCopiaDePeriodosNecesarios Then
@@ -331,7 +331,7 @@ Partial Public Class SalesReports3
             If bSiG_Detectado_Nubes Then    'COGEMOS LAS DE ARCHIVO
                 Dim oSG As New CashClosing(True, True, True, False)
                 Dim nActualizableNube As Decimal = 0
-                For Each nFila In TerminalMaintenanceValidator.ObtenerPeriodos(ParametroSQL("OpcionListar"), ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"))
+                For Each nFila In TerminalMaintenanceValidator.ObtenerTerminales(ParametroSQL("OpcionListar"), ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"))
                     If nFila > nActualizableNube Then nActualizableNube = nFila
                     oSG.iPeriodoCopiaHastaSeguimiento = nFila
                     If oSG.bCopiaDePeriodosNecesarios Then

@@ -75,7 +75,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(5891) & Parametro("Turno").ToString)
 
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(4270) & CStr(Terminales(iteTerMin)))
-                StrNumter = TerminalMaintenanceValidator.GetTerminalDescription(Terminales(iteTerMin))
+                StrNumter = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Terminales(iteTerMin))
                 Imp.EscribirTexto(StrNumter)
 
 
@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
 
 
                 If HayQueNumerar = True Then
-                    Numero = TerminalMaintenanceValidator.GetListingNumber(CDec(Parametro("TerminalInicial")))
+                    Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                     Imp.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(Numero))
                 End If
 
@@ -218,7 +218,7 @@ Partial Public Class SalesReports3
 
             If Me.ParametroSQL("OpcionListar") = "'L'" Then
                 Dim FiltroSQLterminales As String
-                FiltroSQLterminales = TerminalMaintenanceValidator.BuildTerminalFilter(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                FiltroSQLterminales = TerminalMaintenanceValidator.FiltroLocalesTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
 
                 If FiltroSQLterminales.Trim = "()" Then

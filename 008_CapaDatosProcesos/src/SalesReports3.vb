@@ -38,7 +38,7 @@ Partial Public Class SalesReports3
 			End If
 
 			If ParametroSQL("OpcionListar") = "'L'" Then
-				Dim NumerosDeTerminales As String = TerminalMaintenanceValidator.ListaTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+				Dim NumerosDeTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
 				' An empty terminal list is replaced by a condition on Terminal 0 so the AND chain
 				' still forms a valid filter.
@@ -251,7 +251,7 @@ Partial Public Class SalesReports3
 			If NumerarCierres = True Then
 				' The closing number is always read for TerminalInicial, even when a range or
 				' group is listed.
-				Dim NumCierreDia As Integer = TerminalMaintenanceValidator.NumeroCierreDia(CDec(Parametro("TerminalInicial")))
+				Dim NumCierreDia As Integer = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 
 				Imp.EscribirTexto(Traducs.Traducs.Traduc(5897) & NumCierreDia)
 			End If

@@ -105,7 +105,7 @@ Partial Public Class SalesReports3
                 End If
 
                 If heynumera = True Then
-                    NTerminal = TerminalMaintenanceValidator.akdq(Parametro("TerminalInicial"))
+                    NTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
                     impresion.EscribirTexto(Traducs.Traducs.Traduc(5897) & CStr(NTerminal))
                 End If
 
@@ -207,7 +207,7 @@ Partial Public Class SalesReports3
             If Me.ParametroSQL("OpcionListar") = "'L'" Then
 
                 Dim For_Where As String
-                For_Where = TerminalMaintenanceValidator.akcu(CDec(Me.ParametroDec("TerminalInicial")), CDec(Me.ParametroDec("TerminalFinal")), "")
+                For_Where = TerminalMaintenanceValidator.FiltroLocalesTerminales(CDec(Me.ParametroDec("TerminalInicial")), CDec(Me.ParametroDec("TerminalFinal")), "")
 
                 ' An empty terminal list comes back as "()", which is not a valid condition;
                 ' Terminal = 0 keeps the filter valid.
@@ -310,7 +310,7 @@ Partial Public Class SalesReports3
                 ' non-zero; azdb then turns True.
                 If i_Terminal <> 0 Then
 
-                    CadenaTermianl = TerminalMaintenanceValidator.akeb(iTerminales_Double(liTer))
+                    CadenaTermianl = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(iTerminales_Double(liTer))
 
                     'ahora pongo la linea del total
                     azcz.axgm(liTer, zSQL.FechaMinima, _
@@ -348,7 +348,7 @@ Partial Public Class SalesReports3
                 Dim aCajDEAcumulada As New CashClosing(True, True, True, False)
 
 
-                For Each LosMovimientoscdE As Decimal In TerminalMaintenanceValidator.akdc(Me.ParametroSQL("OpcionListar"), Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"))
+                For Each LosMovimientoscdE As Decimal In TerminalMaintenanceValidator.ObtenerTerminales(Me.ParametroSQL("OpcionListar"), Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"))
 
                     ' dsC is reused per terminal; clearing it stops an earlier terminal's rows
                     ' from being merged again.

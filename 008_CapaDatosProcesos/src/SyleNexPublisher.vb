@@ -55,7 +55,7 @@ Partial Public Class SyleNexPublisher
         ' This fails when either the read fails or it returns no rows. The message shows the
         ' terminal id and the text looked up for it.
         If Not _serverConfig.Leer(New Object() {_terminalId}) OrElse Not _serverConfig.HayDatos() Then
-            Return String.Format("Falta configurar los servicios web del terminal: ({0} - {1})", _terminalId, TerminalMaintenanceValidator.akeb(CDec(_terminalId)))
+            Return String.Format("Falta configurar los servicios web del terminal: ({0} - {1})", _terminalId, TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(_terminalId)))
         End If
         Dim messageServerIp As String = _serverConfig.ConfigWebLink.IP_ServidorMensajes
 

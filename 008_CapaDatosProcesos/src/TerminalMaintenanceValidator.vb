@@ -136,9 +136,9 @@ Partial Public Class TerminalMaintenanceValidator
                 If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago" & i) Then    'Traducs.Traducs.Traduc(21887)= Formas de Pago
                     If DatosSerie(mTipoSerie) <> "" Then
                         mFP = DatosTerminal("Forma_Pago" & i)
-                        If PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> TiposFPEspeciales.EntregaCuenta AndAlso
-                           PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> TiposFPEspeciales.GiftCard AndAlso
-                           PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> TiposFPEspeciales.Propina Then
+                        If PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> ModTiposTpv.TiposFPEspeciales.EntregaCuenta AndAlso
+                           PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> ModTiposTpv.TiposFPEspeciales.TarjetaPrepago AndAlso
+                           PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> ModTiposTpv.TiposFPEspeciales.Propina Then
                             ActivaError("")
                         End If
                     End If
@@ -149,7 +149,7 @@ Partial Public Class TerminalMaintenanceValidator
             For i As Integer = 1 To 10
                 If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(22251), "Forma_Pago" & i) Then    'Traducs.Traducs.Traduc(22251) = FP de tarjeta con cuenta relacionada
                     mFP = DatosTerminal("Forma_Pago" & i)
-                    If PaymentFormNames.TipoDeFormaPagoEspecial(mFP) = TiposFPEspeciales.Tarjeta_ConCtaRelacionada Then
+                    If PaymentFormNames.TipoDeFormaPagoEspecial(mFP) = ModTiposTpv.TiposFPEspeciales.Tarjeta_ConCtaRelacionada Then
                         ActivaError("")
                     End If
                 End If
@@ -162,7 +162,7 @@ Partial Public Class TerminalMaintenanceValidator
             If DatosTerminal.FormaPago_ParaErrores <= 0 Then
                 MsgError = Traducs.Traducs.Traduc(4281)  '"Esta opcion está reservada, debe seleccionar una forma de pago" 4281
             Else
-                If PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.FormaPago_ParaErrores) <> TiposFPEspeciales.EntregaCuenta Then
+                If PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.FormaPago_ParaErrores) <> ModTiposTpv.TiposFPEspeciales.EntregaCuenta Then
                     MsgError = Traducs.Traducs.Traduc(4543)
                 End If
             End If
@@ -225,7 +225,7 @@ Partial Public Class TerminalMaintenanceValidator
 
         ' 0 means no card-direct payment; a positive code must be of type
         ' AplazarCobroDeudaTarjetas.
-        If Columna.ColumnName = "Forma_Pago_Directo_Tarjeta" AndAlso DatosTerminal.Forma_Pago_Directo_Tarjeta > 0 AndAlso PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago_Directo_Tarjeta) <> TiposFPEspeciales.AplazarCobroDeudaTarjetas Then
+        If Columna.ColumnName = "Forma_Pago_Directo_Tarjeta" AndAlso DatosTerminal.Forma_Pago_Directo_Tarjeta > 0 AndAlso PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago_Directo_Tarjeta) <> ModTiposTpv.TiposFPEspeciales.AplazarCobroDeudaTarjetas Then
             MsgError = Traducs.Traducs.Traduc(9029)  '9029 Esta forma de pago no es válida. Debe indicar forma de pago tipo tarjeta aplazada
         End If
         If PuedoValidar(Row, Columna, "XXXYYYZZZ", "Numero_Max_Repeticiones_TicFac", "Comentario_Repeticiones_TicFac") Then
@@ -446,37 +446,37 @@ Partial Public Class TerminalMaintenanceValidator
 
             If PuedoValidar(Registro, Columna, "[2]", "Serie", "TipoMovimiento") Then
                 If SeriesTerminalTpv.Serie.Trim <> "" Then
-                    Dim mtipoSerie As TipoSerieEnTerminal = SeriesTerminalTpv.TipoMovimiento
+                    Dim mtipoSerie As ModTiposTpv.TipoSerieEnTerminal = SeriesTerminalTpv.TipoMovimiento
                     Dim mFilaSerie As CapaDatos.DsSeriesTpv.SeriesTpvRow = FiscalRegistry.LeerSerieFiltrada(SeriesTerminalTpv.Serie)
                     Dim mFormaPago As Decimal = 0
 
-                    ' Only FP1_Contabilizada to FP10_Contabilizada pick a payment slot. Any other
+                    ' Only DesvioFormaPago1 to DesvioFormaPago10 pick a payment slot. Any other
                     ' movement type leaves mFormaPago at 0, and its special type is then looked up
                     ' for 0.
                     Select Case mtipoSerie
-                        Case TipoSerieEnTerminal.FP1_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago1
                             mFormaPago = DatosTerminal.Forma_Pago1
-                        Case TipoSerieEnTerminal.FP2_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago2
                             mFormaPago = DatosTerminal.Forma_Pago2
-                        Case TipoSerieEnTerminal.FP3_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago3
                             mFormaPago = DatosTerminal.Forma_Pago3
-                        Case TipoSerieEnTerminal.FP4_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago4
                             mFormaPago = DatosTerminal.Forma_Pago4
-                        Case TipoSerieEnTerminal.FP5_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago5
                             mFormaPago = DatosTerminal.Forma_Pago5
-                        Case TipoSerieEnTerminal.FP6_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago6
                             mFormaPago = DatosTerminal.Forma_Pago6
-                        Case TipoSerieEnTerminal.FP7_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago7
                             mFormaPago = DatosTerminal.Forma_Pago7
-                        Case TipoSerieEnTerminal.FP8_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago8
                             mFormaPago = DatosTerminal.Forma_Pago8
-                        Case TipoSerieEnTerminal.FP9_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago9
                             mFormaPago = DatosTerminal.Forma_Pago9
-                        Case TipoSerieEnTerminal.FP10_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago10
                             mFormaPago = DatosTerminal.Forma_Pago10
                     End Select
 
-                    Dim mTipo As TiposFPEspeciales = PaymentFormNames.TipoDeFormaPagoEspecial(mFormaPago)
+                    Dim mTipo As ModTiposTpv.TiposFPEspeciales = PaymentFormNames.TipoDeFormaPagoEspecial(mFormaPago)
                     Dim mMensajeValidacion As String = ""
                     ' Raised only when the validation returns False and also fills a message; a
                     ' False result with an empty message raises nothing.
@@ -496,117 +496,117 @@ Partial Public Class TerminalMaintenanceValidator
             ForzarLanzamientoCambioCabecera()
             Dim mserieActual As String = ""
             ' Applies from the series line the same rule the header applies to the Forma_Pago
-            ' slots: a series on FPn_Contabilizada requires Forma_Pago n to be of type
+            ' slots: a series on DesvioFormaPagoN requires Forma_Pago n to be of type
             ' EntregaCuenta, GiftCard or Propina.
             If PuedoValidar(Registro, Traducs.Traducs.Traduc(21887), "Serie", "TipoMovimiento") Then   'Traducs.Traducs.Traduc(21887)= Formas de Pago)
                 mserieActual = SeriesTerminalTpv.Serie
-                Dim mTipoFP As TiposFPEspeciales
-                Dim mTipoSerieEnTerm As TipoSerieEnTerminal = SeriesTerminalTpv.TipoMovimiento
-                ' This range test relies on FP1_Contabilizada to FP10_Contabilizada being
+                Dim mTipoFP As ModTiposTpv.TiposFPEspeciales
+                Dim mTipoSerieEnTerm As ModTiposTpv.TipoSerieEnTerminal = SeriesTerminalTpv.TipoMovimiento
+                ' This range test relies on DesvioFormaPago1 to DesvioFormaPago10 being
                 ' consecutive values of TipoSerieEnTerminal; any other movement type skips the
                 ' check.
-                If mTipoSerieEnTerm >= TipoSerieEnTerminal.FP1_Contabilizada AndAlso
-                 mTipoSerieEnTerm <= TipoSerieEnTerminal.FP10_Contabilizada Then
+                If mTipoSerieEnTerm >= ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago1 AndAlso
+                 mTipoSerieEnTerm <= ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago10 Then
 
                     Select Case mTipoSerieEnTerm
-                        Case TipoSerieEnTerminal.FP1_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago1
                             ' mserieActual is not trimmed here, unlike the Serie tests above, so a
                             ' Serie made only of blanks still triggers this check.
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago1") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago1)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP2_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago2
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago2") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago2)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP3_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago3
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago3") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago3)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP4_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago4
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago4") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago4)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP5_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago5
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago5") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago5)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP6_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago6
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago6") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago6)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP7_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago7
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago7") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago7)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP8_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago8
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago8") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago8)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP9_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago9
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago9") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago9)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP10_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago10
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago10") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago10)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
@@ -898,4 +898,262 @@ Partial Public Class TerminalMaintenanceValidator
             DatosTerminal.AlRecuperar_TicAparcado = 1                        '10334 Al recuperar tic. aparcado"", "Recuperar"
         End If
     End Sub
+
+    ''' <summary>
+    ''' Checks of the sushi module's header columns. Its columns are flags, so nothing is
+    ''' rejected.
+    ''' </summary>
+    Public Sub CampoCabeceraParaTerminales_Modulo_Sushi(ByRef Columna As DataColumn, ByRef Row As DataRow, ByRef Valor As Object, ByRef MsgError As String)
+    End Sub
+
+    ''' <summary>
+    ''' Entry notices (LE) module: the delivery price type accepts 0 to 5.
+    ''' </summary>
+    Public Sub CampoCabeceraParaTerminales_Segun_AccesoModuloLE(ByRef Columna As DataColumn, ByRef Row As DataRow, ByRef Valor As Object, ByRef MsgError As String)
+        If Columna.ColumnName = "Tipo_Precio_SDO" AndAlso (DatosTerminal.Tipo_Precio_SDO < 0 Or DatosTerminal.Tipo_Precio_SDO > 5) Then MsgError = Traducs.Traducs.Traduc(6330)    'Tipo de precio incorrecto
+    End Sub
+
+    ''' <summary>
+    ''' Delivery module: a management documents printer, when given, must exist.
+    ''' </summary>
+    Public Sub CampoCabeceraParaTerminales_Modulo_Delivery(ByRef Columna As DataColumn, ByRef Row As DataRow, ByRef Valor As Object, ByRef MsgError As String)
+        If Columna.ColumnName = "Impresora_DocumentosGestion" AndAlso DatosTerminal.Impresora_DocumentosGestion > 0 AndAlso Not (New PrintSettings).Leer(DatosTerminal.Impresora_DocumentosGestion) Then
+            MsgError = Traducs.Traducs.Traduc(8261)      '8261 Impresora no existente
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Leisure (entries and clock-in) module: the entries price type accepts 0 to 5.
+    ''' </summary>
+    Public Sub CampoCabeceraParaTerminales_Modulo_Fichaje(ByRef Columna As DataColumn, ByRef Row As DataRow, ByRef Valor As Object, ByRef MsgError As String)
+        If Columna.ColumnName = "Tipo_Precio_Entradas" AndAlso (DatosTerminal.Tipo_Precio_Entradas < 0 Or DatosTerminal.Tipo_Precio_Entradas > 5) Then MsgError = Traducs.Traducs.Traduc(6330)    'Tipo de precio incorrecto
+    End Sub
+
+    ''' <summary>
+    ''' Fleet module: a default delivery person, when given, must exist.
+    ''' </summary>
+    Public Sub CampoCabeceraParaTerminales_Modulo_Flota(ByRef Columna As DataColumn, ByRef Row As DataRow, ByRef Valor As Object, ByRef MsgError As String)
+        If Columna.ColumnName = "Repartidor_PorDefecto" AndAlso DatosTerminal.Repartidor_PorDefecto > 0 AndAlso
+            ContarFilas("Repartidores", "Codigo = @Codigo", DatosTerminal.Repartidor_PorDefecto) = 0 Then
+            MsgError = "Repartidor inexistente."
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The series this terminal has for a movement type, or "" when it has none or the series
+    ''' lines are not linked.
+    ''' </summary>
+    Private Function DatosSerie(ByVal TipoMovimiento As Integer) As String
+        If Lin(5) Is Nothing Then Return ""
+        For Each Fila As CapaDatos.DsTerminales.TerminalesSeriesRow In Lin(5).Select(String.Format("TipoMovimiento = {0}", TipoMovimiento))
+            If Not Fila.IsNull("Serie") Then Return Fila.Serie
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The cash-package master of terminal Terminal, 0 when it has none: a terminal that is
+    ''' itself subordinate to another cannot be a master.
+    ''' </summary>
+    Private Function zTer_BuscarMontoTermsInferiores(ByVal Terminal As Decimal) As Decimal
+        Dim Fila As CapaDatos.DsTerminales.TerminalesRow = LeerTerminal(Terminal)
+        If Fila Is Nothing OrElse Fila.IsNull("TerminalMasterCaja") Then Return 0
+        Return Fila.TerminalMasterCaja
+    End Function
+
+    ''' <summary>
+    ''' How many terminals have Terminal as their cash-package master.
+    ''' </summary>
+    Private Function zTer_BuscarNumRestriccionesTermInferiores(ByVal Terminal As Decimal) As Integer
+        Return ContarFilas("Terminales", "TerminalMasterCaja = @Codigo", Terminal)
+    End Function
+
+    ''' <summary>
+    ''' False, with the reason in MsgError, when Serie is not a series of the point of sale.
+    ''' </summary>
+    Private Function zTer_ExisteSerieEnTerminal(ByVal Terminal As Decimal, ByVal Serie As String, ByRef MsgError As String) As Boolean
+        If ContarFilas("SeriesTpv", "Serie = @Codigo", Serie.Trim) > 0 Then Return True
+        MsgError = String.Format("La serie {0} del terminal {1} no existe.", Serie.Trim, Terminal)
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' A series used for a movement type must exist. False, with the reason in MsgError,
+    ''' otherwise.
+    ''' </summary>
+    Private Function ValidarTipoSerieSegunTipoFormaPagoEspecial(ByVal TipoSerie As ModTiposTpv.TipoSerieEnTerminal, ByVal FilaSerie As CapaDatos.DsSeriesTpv.SeriesTpvRow,
+                                                                ByRef MsgError As String, ByVal TipoFormaPago As ModTiposTpv.TiposFPEspeciales) As Boolean
+        If FilaSerie Is Nothing Then
+            MsgError = String.Format("La serie del tipo de movimiento {0} no existe.", CInt(TipoSerie))
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' True when another cash-opening block of this terminal overlaps the dates given.
+    ''' </summary>
+    Private Function EmpleadoTieneAcceso(ByVal Linea As Decimal, ByVal FechaInicial As Date, ByVal FechaFinal As Date) As Boolean
+        For Each Fila As CapaDatos.DsTerminales.TerminalesBloqueosAperturaCajaRow In Lin(6).Select(String.Format("Linea <> {0}", Linea))
+            If Fila.IsNull("Fecha_Inicial") OrElse Fila.IsNull("Fecha_Final") Then Continue For
+            If Fila.Fecha_Inicial <= FechaFinal AndAlso FechaInicial <= Fila.Fecha_Final Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' True when some auxiliary printer line sends its notices to a kitchen monitor.
+    ''' </summary>
+    Private Shared Function HayImpresorasConAvisos() As Boolean
+        Using ta As New zTableAdapter
+            Return CInt(ta.EjecutarEscalar("SELECT COUNT(*) FROM Terminales_Impresoras_Auxiliares WHERE Ruta_Monitor_Cocina <> ''")) > 0
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Adds a series line, with no series and no printers, for each movement type.
+    ''' </summary>
+    Public Sub CrearSeriesPorDefecto()
+        For Each Tipo As ModTiposTpv.TipoSerieEnTerminal In [Enum].GetValues(GetType(ModTiposTpv.TipoSerieEnTerminal))
+            Dim Fila As CapaDatos.DsTerminales.TerminalesSeriesRow = Lin(5).NewRow
+            Fila.Terminal = DatosTerminal.Codigo
+            Fila.TipoMovimiento = Tipo
+            Fila.Serie = ""
+            Fila.Impresora = 0
+            Fila.ImpresoraComprobante = 0
+            Fila.ImpresoraOpcional = 0
+            Lin(5).Rows.Add(Fila)
+        Next
+    End Sub
+
+#Region "Consultas de terminales"
+
+    Private Shared Sub LeerTerminales(ByVal Tabla As DataTable, ByVal Filtro As String, ByVal ParamArray Valores() As Object)
+        Dim Parametros As New List(Of SqlClient.SqlParameter)
+        For i As Integer = 0 To Valores.Length - 1
+            Parametros.Add(New SqlClient.SqlParameter(If(i = 0, "@Codigo", "@Valor" & i), Valores(i)))
+        Next
+        Using ta As New zTableAdapter
+            ta.FillConParametros(Tabla, "*", "Terminales", Filtro, Parametros, "Codigo")
+        End Using
+    End Sub
+
+    Private Shared Function ContarFilas(ByVal NombreTabla As String, ByVal Filtro As String, ByVal Codigo As Object) As Integer
+        Using ta As New zTableAdapter
+            Return CInt(ta.EjecutarEscalarConParametros("SELECT COUNT(*) FROM " & NombreTabla & " WHERE " & Filtro,
+                                                        New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Codigo)}))
+        End Using
+    End Function
+
+    Private Shared Function LeerTerminal(ByVal Terminal As Decimal) As CapaDatos.DsTerminales.TerminalesRow
+        Dim Tabla As New CapaDatos.DsTerminales.TerminalesDataTable
+        LeerTerminales(Tabla, "Codigo = @Codigo", Terminal)
+        If Tabla.Rows.Count = 0 Then Return Nothing
+        Return Tabla(0)
+    End Function
+
+    ''' <summary>
+    ''' The condition that keeps the terminals of the locals LocalInicial to LocalFinal, as
+    ''' "(Prefijo + Terminal = n OR ...)"; "()" when none has a local in that range.
+    ''' </summary>
+    Public Shared Function FiltroLocalesTerminales(ByVal LocalInicial As Decimal, ByVal LocalFinal As Decimal, ByVal Prefijo As String) As String
+        Dim Tabla As New CapaDatos.DsTerminales.TerminalesDataTable
+        LeerTerminales(Tabla, "Codigo_Local >= @Codigo AND Codigo_Local <= @Valor1", LocalInicial, LocalFinal)
+        Dim Condiciones As New List(Of String)
+        For Each Fila As CapaDatos.DsTerminales.TerminalesRow In Tabla.Rows
+            Condiciones.Add(Prefijo & "Terminal = " & Fila.Codigo.ToString(Globalization.CultureInfo.InvariantCulture))
+        Next
+        Return "(" & String.Join(" OR ", Condiciones) & ")"
+    End Function
+
+    ''' <summary>
+    ''' The terminals a listing covers: for "'L'" those of the locals Inicial to Final, for "'G'"
+    ''' those of the terminal groups Inicial to Final, otherwise the terminals Inicial to Final.
+    ''' </summary>
+    Public Shared Function ObtenerTerminales(ByVal OpcionListar As String, ByVal Inicial As Decimal, ByVal Final As Decimal) As List(Of Decimal)
+        Dim Terminales As New List(Of Decimal)
+        Dim Tabla As New DataTable
+        Dim Parametros As New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Inicial", Inicial), New SqlClient.SqlParameter("@Final", Final)}
+        Using ta As New zTableAdapter
+            Select Case OpcionListar
+                Case "'L'"
+                    ta.FillConParametros(Tabla, "Codigo AS Terminal", "Terminales", "Codigo_Local >= @Inicial AND Codigo_Local <= @Final", Parametros, "Codigo")
+                Case "'G'"
+                    ta.FillConParametros(Tabla, "DISTINCT Terminal", "Grupos_De_Terminales_Lineas", "Codigo >= @Inicial AND Codigo <= @Final", Parametros, "Terminal")
+                Case Else
+                    ta.FillConParametros(Tabla, "Codigo AS Terminal", "Terminales", "Codigo >= @Inicial AND Codigo <= @Final", Parametros, "Codigo")
+            End Select
+        End Using
+        For Each Fila As DataRow In Tabla.Rows
+            If Not IsDBNull(Fila("Terminal")) Then Terminales.Add(CDec(Fila("Terminal")))
+        Next
+        Return Terminales
+    End Function
+
+    ''' <summary>
+    ''' The terminal's description, "" when it does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerDescripcionTerminal(ByVal Terminal As Decimal) As String
+        Dim Fila As CapaDatos.DsTerminales.TerminalesRow = LeerTerminal(Terminal)
+        If Fila Is Nothing OrElse Fila.IsNull("Descripcion") Then Return ""
+        Return Fila.Descripcion
+    End Function
+
+    ''' <summary>
+    ''' The company name the terminal prints on its reports, "" when it does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerRazonSocialTerminal(ByVal Terminal As Decimal) As String
+        Dim Fila As CapaDatos.DsTerminales.TerminalesRow = LeerTerminal(Terminal)
+        If Fila Is Nothing OrElse Fila.IsNull("Informes_Nombre_Empresa") Then Return ""
+        Return Fila.Informes_Nombre_Empresa
+    End Function
+
+    ''' <summary>
+    ''' The local the terminal belongs to, 0 when it does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerCodigoLocal(ByVal Terminal As Decimal) As Decimal
+        Dim Fila As CapaDatos.DsTerminales.TerminalesRow = LeerTerminal(Terminal)
+        If Fila Is Nothing OrElse Fila.IsNull("Codigo_Local") Then Return 0
+        Return Fila.Codigo_Local
+    End Function
+
+    ''' <summary>
+    ''' The first terminal group that holds the terminal, 0 when none does.
+    ''' </summary>
+    Public Shared Function ObtenerGrupoTerminal(ByVal Terminal As Decimal) As Decimal
+        Using ta As New zTableAdapter
+            Dim Grupo As Object = ta.EjecutarEscalarConParametros("SELECT MIN(Codigo) FROM Grupos_De_Terminales_Lineas WHERE Terminal = @Terminal",
+                                                                  New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", Terminal)})
+            If Grupo Is Nothing OrElse IsDBNull(Grupo) Then Return 0
+            Return CDec(Grupo)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Every terminal's code and description.
+    ''' </summary>
+    Public Shared Function TablaTerminales() As DataTable
+        Dim Tabla As New DataTable("Terminales")
+        Using ta As New zTableAdapter
+            ta.Fill(Tabla, "Codigo, Descripcion", "Terminales", "", "Codigo")
+        End Using
+        Return Tabla
+    End Function
+
+    ''' <summary>
+    ''' The next number of the terminal's listings: Numeracion_Informes goes up by one and is
+    ''' returned. 0 when the terminal does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerNumeroListado(ByVal Terminal As Decimal) As Decimal
+        Dim Fila As CapaDatos.DsTerminales.TerminalesRow = LeerTerminal(Terminal)
+        If Fila Is Nothing Then Return 0
+        Dim Numero As Decimal = If(Fila.IsNull("Numeracion_Informes"), 0, Fila.Numeracion_Informes) + 1
+        Using ta As New zTableAdapter
+            ta.EjecutarEscalarConParametros("UPDATE Terminales SET Numeracion_Informes = @Numero WHERE Codigo = @Codigo",
+                                            New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Numero", Numero), New SqlClient.SqlParameter("@Codigo", Terminal)})
+        End Using
+        Return Numero
+    End Function
+
+#End Region
 End Class

@@ -42,7 +42,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim StFiltroTerminales As String = TerminalMaintenanceValidator.Rango(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim StFiltroTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' An empty selection comes back as "()", which is not a valid condition; it is
                 ' replaced with a test on terminal 0. The replacement keeps its leading and
                 ' trailing spaces because the concatenation below adds none around it.

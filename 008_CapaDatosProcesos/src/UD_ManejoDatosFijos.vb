@@ -307,41 +307,41 @@ Partial Public Class GroupHeaderValidator
         End If
 
         ' This check never reads G1_Grupo_Activo, so repeated rooms are reported whether or not
-        ' group 1 is active. The parameterless AcumularSalon call opens each group's run of five
-        ' values. HaySalonRepetido is read only after all five have been passed, so keep that
+        ' group 1 is active. The LimpiarSalonesRepetidos call opens each group's run of five
+        ' values. vgHayRepetidosEnListaSalones is read only after all five have been passed, so keep that
         ' order if a room slot is added.
         If PuedoValidar(FilaActual, Columna, Traducs.Traducs.Traduc(6887), "G1_Grupo_Activo", "G1_Salon1", "G1_Salon2", "G1_Salon3", "G1_Salon4", "G1_Salon5") Then
-            AcumularSalon()
-            AcumularSalon(GroupConfig.G1_Salon1)
-            AcumularSalon(GroupConfig.G1_Salon2)
-            AcumularSalon(GroupConfig.G1_Salon3)
-            AcumularSalon(GroupConfig.G1_Salon4)
-            AcumularSalon(GroupConfig.G1_Salon5)
-            If HaySalonRepetido Then
+            LimpiarSalonesRepetidos()
+            SalonRepetido(GroupConfig.G1_Salon1)
+            SalonRepetido(GroupConfig.G1_Salon2)
+            SalonRepetido(GroupConfig.G1_Salon3)
+            SalonRepetido(GroupConfig.G1_Salon4)
+            SalonRepetido(GroupConfig.G1_Salon5)
+            If vgHayRepetidosEnListaSalones Then
                 ActivaError("")
             End If
         End If
 
         If PuedoValidar(FilaActual, Columna, Traducs.Traducs.Traduc(6887), "G2_Grupo_Activo", "G2_Salon1", "G2_Salon2", "G2_Salon3", "G2_Salon4", "G2_Salon5") Then
-            AcumularSalon()
-            AcumularSalon(GroupConfig.G2_Salon1)
-            AcumularSalon(GroupConfig.G2_Salon2)
-            AcumularSalon(GroupConfig.G2_Salon3)
-            AcumularSalon(GroupConfig.G2_Salon4)
-            AcumularSalon(GroupConfig.G2_Salon5)
-            If HaySalonRepetido Then
+            LimpiarSalonesRepetidos()
+            SalonRepetido(GroupConfig.G2_Salon1)
+            SalonRepetido(GroupConfig.G2_Salon2)
+            SalonRepetido(GroupConfig.G2_Salon3)
+            SalonRepetido(GroupConfig.G2_Salon4)
+            SalonRepetido(GroupConfig.G2_Salon5)
+            If vgHayRepetidosEnListaSalones Then
                 ActivaError("")
             End If
         End If
 
         If PuedoValidar(FilaActual, Columna, Traducs.Traducs.Traduc(6887), "G3_Grupo_Activo", "G3_Salon1", "G3_Salon2", "G3_Salon3", "G3_Salon4", "G3_Salon5") Then
-            AcumularSalon()
-            AcumularSalon(GroupConfig.G3_Salon1)
-            AcumularSalon(GroupConfig.G3_Salon2)
-            AcumularSalon(GroupConfig.G3_Salon3)
-            AcumularSalon(GroupConfig.G3_Salon4)
-            AcumularSalon(GroupConfig.G3_Salon5)
-            If HaySalonRepetido Then
+            LimpiarSalonesRepetidos()
+            SalonRepetido(GroupConfig.G3_Salon1)
+            SalonRepetido(GroupConfig.G3_Salon2)
+            SalonRepetido(GroupConfig.G3_Salon3)
+            SalonRepetido(GroupConfig.G3_Salon4)
+            SalonRepetido(GroupConfig.G3_Salon5)
+            If vgHayRepetidosEnListaSalones Then
                 ActivaError("")
             End If
         End If

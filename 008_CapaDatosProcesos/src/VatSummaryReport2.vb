@@ -50,7 +50,7 @@ Partial Public Class SalesReports3
 
 
             If ParametroSQL("OpcionListar") = "'L'" Then
-                Dim FiltroTerminales As String = TerminalMaintenanceValidator.GenerarFiltroLista(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim FiltroTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
                 ' An empty list yields "()", which is replaced by a terminal-0 condition. The
                 ' replacement keeps its leading and trailing spaces because the concatenation
@@ -543,7 +543,7 @@ Partial Public Class SalesReports3
 
             If HayQueNumerar Then
                 ' Only TerminalInicial is used, whatever the listing option.
-                NumeroSerie = TerminalMaintenanceValidator.SacoNumeroSerieTerminalInf(CDec(Parametro("TerminalInicial")))
+                NumeroSerie = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
 
                 ImpGral.EscribirTexto(Traduc(5897) & NumeroSerie)
             End If

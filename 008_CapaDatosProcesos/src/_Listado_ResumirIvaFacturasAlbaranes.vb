@@ -40,7 +40,7 @@ Partial Public Class IvaTerminalListing
 
 
         If ParametroSQL("OpcionListar") = "'L'" Then
-            Dim xRangoTerminales As String = TerminalMaintenanceValidator.zRangoTerminales(ParametroDec("TerminalInicial"), _
+            Dim xRangoTerminales As String = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), _
                                                               ParametroDec("TerminalFinal"), "")
 
             ' An empty range comes back as "()", which is not a valid condition. Terminal = 0 is
@@ -96,7 +96,7 @@ Partial Public Class IvaTerminalListing
             ' of consecutive rows for one terminal gives its own block. The xTerminal > 0 test
             ' skips this before the first row.
             If xfDocumentoCabeceraPuente.Terminal <> xTerminal And xTerminal > 0 Then
-                xRazoSocialTpv = TerminalMaintenanceValidator.zRazonSocialTerminal(xTerminal)
+                xRazoSocialTpv = TerminalMaintenanceValidator.ObtenerRazonSocialTerminal(xTerminal)
                 For I As Integer = 0 To 99
                     If DtResBase(I) <> 0 Then
                         xPosF = xPosF + 1
@@ -217,7 +217,7 @@ Partial Public Class IvaTerminalListing
 
         ' The last terminal is never followed by a change, so its totals are written here.
         If xTerminal > 0 Then
-            xRazoSocialTpv = TerminalMaintenanceValidator.zRazonSocialTerminal(xTerminal)
+            xRazoSocialTpv = TerminalMaintenanceValidator.ObtenerRazonSocialTerminal(xTerminal)
             For I As Integer = 0 To 99
                 If DtResBase(I) <> 0 Then
                     xPosF = xPosF + 1

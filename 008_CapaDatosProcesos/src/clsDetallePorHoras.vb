@@ -89,7 +89,7 @@ Inherits ParameterListing
         'por terminal
         If ParametroSQL("OpcionListar") = "'L'" Then
 
-            WPagShow = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+            WPagShow = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
             ' When the builder returns an empty "()", it is replaced with a condition on Terminal
             ' 0, so the WHERE stays valid SQL.
             If WPagShow.Trim() = "()" Then
@@ -405,7 +405,7 @@ Inherits ParameterListing
         '-------------------
         If SeNumera Then
             ' The number line is printed only when HayQueNumerar is set.
-            wConNum = TerminalMaintenanceValidator.akdq(Parametro("TerminalInicial"))
+            wConNum = TerminalMaintenanceValidator.ObtenerNumeroListado(Parametro("TerminalInicial"))
             ImpresionG.EscribirTexto(Traduc(5897) & wConNum)
         End If
 
@@ -568,7 +568,7 @@ Inherits ParameterListing
         'por terminal
         If ParametroSQL("OpcionListar") = "'L'" Then
 
-            WPagShow = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+            WPagShow = TerminalMaintenanceValidator.FiltroLocalesTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
             ' An empty "()" from the builder is replaced so the WHERE stays valid. The text must
             ' keep its own spaces around it.
             If WPagShow.Trim() = "()" Then
