@@ -773,7 +773,7 @@ Partial Public Class ArticleImporter2
                     Dim dli As DsClientes.ClientesRow
                     ' A code that has no row in the customer table is rejected, even when the
                     ' points table holds it.
-                    dli = CustomerMaintenance.GetCustomerRow(cod)
+                    dli = CustomerMaintenance.ObtenerCliente(cod)
 
                     If dli Is Nothing Then
 

@@ -847,4 +847,231 @@ Partial Public Class CustomerMaintenance
 
     End Sub
 
+    ''' <summary>
+    ''' How an order document is entered: the editing modes and where articles are asked for.
+    ''' </summary>
+    Public Enum OrderFlowKind
+        NoPedir = 0
+        SoloEnComanda = 1
+        SoloEnDetalles = 2
+        EnLasDos = 3
+        EditandoPedido = 4
+        EditandoPedidoCliente = 5
+        EditandoPedidoProveedor = 6
+        EditandoPedidoClienteOProveedor = 7
+        GestionarComoTiendaLibre = 8
+        Industrial = 9
+        Tienda = 10
+    End Enum
+
+    ''' <summary>
+    ''' What EstablecerBloqueo does with the edit lock of the customer read.
+    ''' </summary>
+    Public Enum AccionBloqueo
+        Nada = 0
+        Bloquear = 1
+    End Enum
+
+    ''' <summary>
+    ''' Nada releases the edit lock of the customer read; Bloquear takes it again.
+    ''' </summary>
+    Public Sub EstablecerBloqueo(ByVal Accion As AccionBloqueo)
+        If Accion = AccionBloqueo.Bloquear Then
+            Bloquear()
+        Else
+            Desbloquear()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The customer's branch with that code, Nothing when the branches are not read or it has
+    ''' none.
+    ''' </summary>
+    Public Function ObtenerDelegacion(ByVal Delegacion As Decimal) As CapaDatos.DsClientes.Clientes_DelegacionesRow
+        If Lin(3) Is Nothing Then Return Nothing
+        For Each Fila As CapaDatos.DsClientes.Clientes_DelegacionesRow In Lin(3).Select(String.Format("Delegacion = {0}", Delegacion))
+            Return Fila
+        Next
+        Return Nothing
+    End Function
+
+#Region "Consultas de clientes"
+
+    ''' <summary>
+    ''' The customer record that meets Filtro, Nothing when none does.
+    ''' </summary>
+    Public Shared Function FichaCliente(ByVal Filtro As String) As CapaDatos.DsClientes.ClientesRow
+        Dim Tabla As New CapaDatos.DsClientes.ClientesDataTable
+        Using ta As New CapaUtil.zTableAdapter
+            ta.Fill(Tabla, "*", "Clientes", Filtro, "Codigo", True)
+        End Using
+        If Tabla.Rows.Count = 0 Then Return Nothing
+        Return Tabla(0)
+    End Function
+
+    ''' <summary>
+    ''' The customer record, Nothing when the code does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerCliente(ByVal Codigo As Decimal) As CapaDatos.DsClientes.ClientesRow
+        Dim Tabla As New CapaDatos.DsClientes.ClientesDataTable
+        Using ta As New CapaUtil.zTableAdapter
+            ta.FillConParametros(Tabla, "*", "Clientes", "Codigo = @Codigo", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Codigo)}, "", True)
+        End Using
+        If Tabla.Rows.Count = 0 Then Return Nothing
+        Return Tabla(0)
+    End Function
+
+    Public Shared Function ExisteCliente(ByVal Codigo As Decimal) As Boolean
+        Return ObtenerCliente(Codigo) IsNot Nothing
+    End Function
+
+    ''' <summary>
+    ''' A maintenance with the customer read; its CustomerRow is Nothing when the code does not
+    ''' exist.
+    ''' </summary>
+    Public Shared Function LeerCliente(ByVal Codigo As Decimal) As CustomerMaintenance
+        Dim Cliente As New CustomerMaintenance(False, False, False, False, False)
+        Cliente.Leer(Codigo)
+        Return Cliente
+    End Function
+
+    ''' <summary>
+    ''' The customer's fiscal name, or its trade name with NombreComercial, preceded by the code
+    ''' with ConCodigo. "" when the code does not exist.
+    ''' </summary>
+    Public Shared Function NombreCliente(ByVal Codigo As Decimal, ByVal NombreComercial As Boolean, ByVal ConCodigo As Boolean) As String
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = ObtenerCliente(Codigo)
+        If Fila Is Nothing Then Return ""
+        Dim Nombre As String = If(NombreComercial, Fila("Nombre_Comercial"), Fila("Nombre_Fiscal")).ToString
+        If ConCodigo Then Nombre = Codigo.ToString & " " & Nombre
+        Return Nombre
+    End Function
+
+    ''' <summary>
+    ''' The street number of a delivery customer: the sub-customer's when one is given, else the
+    ''' customer's own.
+    ''' </summary>
+    Public Shared Function NumeroSubCliente(ByVal Codigo As Decimal, ByVal SubCliente As Decimal) As String
+        If SubCliente <> 0 Then
+            Using ta As New CapaUtil.zTableAdapter
+                Dim Numero As Object = ta.EjecutarEscalarConParametros("SELECT Numero FROM Clientes_SDO WHERE Codigo = @Codigo",
+                                                                       New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", SubCliente)})
+                If Numero Is Nothing OrElse IsDBNull(Numero) Then Return ""
+                Return Numero.ToString
+            End Using
+        End If
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = ObtenerCliente(Codigo)
+        If Fila Is Nothing Then Return ""
+        Return Fila("Numero_SDO").ToString
+    End Function
+
+    ''' <summary>
+    ''' The address followed by its street number, when there is one.
+    ''' </summary>
+    Public Shared Function DireccionAComponer(ByVal Direccion As String, ByVal Numero As String) As String
+        If String.IsNullOrEmpty(Numero) OrElse Numero.Trim = "" Then Return Direccion.Trim
+        Return Direccion.Trim & ", " & Numero.Trim
+    End Function
+
+    ''' <summary>
+    ''' True when the customer's holidays keep document type TipoDocumento (1 orders, 2 delivery
+    ''' notes, 3 invoices) from being made on Fecha.
+    ''' </summary>
+    Public Shared Function ExcluirPorCalendarioEntrega(ByVal Codigo As Decimal, ByVal Fecha As Date, ByVal TipoDocumento As Integer) As Boolean
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = ObtenerCliente(Codigo)
+        If Fila Is Nothing Then Return False
+        Dim Columna As String
+        Select Case TipoDocumento
+            Case 1 : Columna = "En_Vacaciones_No_Pedidos"
+            Case 2 : Columna = "En_Vacaciones_No_Albaranes"
+            Case Else : Columna = "En_Vacaciones_No_Facturas"
+        End Select
+        If IsDBNull(Fila(Columna)) OrElse Not CBool(Fila(Columna)) Then Return False
+        For i As Integer = 1 To 4
+            If IsDBNull(Fila("Fecha_Inicio_Vacaciones" & i)) OrElse IsDBNull(Fila("Fecha_Final_Vacaciones" & i)) Then Continue For
+            Dim Inicio As Date = CDate(Fila("Fecha_Inicio_Vacaciones" & i)).Date
+            Dim Final As Date = CDate(Fila("Fecha_Final_Vacaciones" & i)).Date
+            If Inicio = CapaUtil.zSQL.FechaMinima().Date Then Continue For
+            If Fecha.Date >= Inicio AndAlso Fecha.Date <= Final Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The month the customer's card expires, 0 when the customer does not exist or has no
+    ''' expiry date.
+    ''' </summary>
+    Public Shared Function MesCaducidadTarjeta(ByVal Codigo As Decimal) As Integer
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = ObtenerCliente(Codigo)
+        If Fila Is Nothing OrElse IsDBNull(Fila("Fecha_CaducidadTarjeta")) Then Return 0
+        Return CDate(Fila("Fecha_CaducidadTarjeta")).Month
+    End Function
+
+    ''' <summary>
+    ''' The customer's type, 0 when the customer does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerTipoCliente(ByVal Codigo As Decimal) As Decimal
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = ObtenerCliente(Codigo)
+        If Fila Is Nothing OrElse IsDBNull(Fila("Tipo_Cliente")) Then Return 0
+        Return CDec(Fila("Tipo_Cliente"))
+    End Function
+
+    ''' <summary>
+    ''' True while some customer record is being edited: the customers cannot be locked as a
+    ''' whole.
+    ''' </summary>
+    Public Shared Function IsInUse() As Boolean
+        Using Bloqueo As New CapaUtil.zClsBloqueo(CapaUtil.zClsBloqueo.TBlo.Edicion)
+            Return Not Bloqueo.BloquearEdicionJerarquicamenteNEW("Clientes", Nothing)
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The customer's accumulated points: the sum of its points history, plus the points merged
+    ''' into the record. Filtro, when given, narrows the history lines counted.
+    ''' </summary>
+    Public Shared Function PuntosAcumulados(ByVal Codigo As Decimal, ByVal Filtro As String) As Decimal
+        Dim Where As String = "Cod_Cliente = @Codigo"
+        If Not String.IsNullOrEmpty(Filtro) Then Where &= " AND (" & Filtro & ")"
+        Dim Puntos As Decimal = 0
+        Using ta As New CapaUtil.zTableAdapter
+            Dim Suma As Object = ta.EjecutarEscalarConParametros("SELECT SUM(Puntos) FROM Puntos_Historico WHERE " & Where,
+                                                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Codigo)})
+            If Suma IsNot Nothing AndAlso Not IsDBNull(Suma) Then Puntos = CDec(Suma)
+        End Using
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = ObtenerCliente(Codigo)
+        If Fila IsNot Nothing AndAlso Not IsDBNull(Fila("Puntos_Fusion")) Then Puntos += CDec(Fila("Puntos_Fusion"))
+        Return Puntos
+    End Function
+
+    ''' <summary>
+    ''' Writes a line of Puntos points (negative to take them off) to the customer's points
+    ''' history. False, with the reason in MsgError, when the customer does not exist or the
+    ''' line cannot be saved.
+    ''' </summary>
+    Public Shared Function AnotarPuntos(ByVal Codigo As Decimal, ByVal Puntos As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal, ByRef MsgError As String) As Boolean
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = ObtenerCliente(Codigo)
+        If Fila Is Nothing Then
+            MsgError = String.Format("El cliente {0} no existe.", Codigo)
+            Return False
+        End If
+        Using ta As New CapaUtil.zTableAdapter
+            Dim Linea As Object = ta.EjecutarEscalarConParametros("SELECT MAX(Nlinea) FROM Puntos_Historico WHERE Fecha = @Fecha",
+                                                                  New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Fecha", Fecha)})
+            Dim Nlinea As Decimal = If(Linea Is Nothing OrElse IsDBNull(Linea), 0, CDec(Linea)) + 1
+            ta.EjecutarEscalarConParametros("INSERT INTO Puntos_Historico (Fecha, Nlinea, Cod_Cliente, Terminal, Nombre, Puntos) VALUES (@Fecha, @Nlinea, @Codigo, @Terminal, @Nombre, @Puntos)",
+                                            New List(Of SqlClient.SqlParameter) From {
+                                                New SqlClient.SqlParameter("@Fecha", Fecha), New SqlClient.SqlParameter("@Nlinea", Nlinea),
+                                                New SqlClient.SqlParameter("@Codigo", Codigo), New SqlClient.SqlParameter("@Terminal", Terminal),
+                                                New SqlClient.SqlParameter("@Nombre", Fila("Nombre_Fiscal").ToString), New SqlClient.SqlParameter("@Puntos", Puntos)})
+            If ta.ErrorCodigo <> 0 Then
+                MsgError = ta.ErrorDescripcion
+                Return False
+            End If
+        End Using
+        Return True
+    End Function
+
+#End Region
+
 End Class

@@ -511,7 +511,7 @@ Partial Public Class DeliveryNoteFileImporter
             Dim paymentForm As Decimal = parameters.FormaDePago
             Dim priceListCode As Decimal = parameters.TarifaVenta
 
-            If Not CustomerMaintenance.CustomerExists(customerCode) Then
+            If Not CustomerMaintenance.ExisteCliente(customerCode) Then
                 messages = messages & String.Format("EL CLIENTE {0} NO EXISTE.", customerCode) & vbCrLf
                 hasErrors = True
                 Exit Sub

@@ -363,4 +363,42 @@ Partial Public Class EmployeeMaintenance
 
 #End Region
 
+#Region "Consultas de empleados"
+
+    Private Shared Function LeerEmpleados(ByVal Filtro As String, ByVal Valor As Object) As CapaDatos.DsCamareros.CamarerosDataTable
+        Dim Tabla As New CapaDatos.DsCamareros.CamarerosDataTable
+        Using ta As New CapaUtil.zTableAdapter
+            ta.FillConParametros(Tabla, "*", "Camareros", Filtro, New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Valor", Valor)}, "Codigo", True)
+        End Using
+        Return Tabla
+    End Function
+
+    ''' <summary>
+    ''' True when an employee with that code exists.
+    ''' </summary>
+    Public Shared Function ExisteEmpleado(ByVal Codigo As Decimal) As Boolean
+        Return LeerEmpleados("Codigo = @Valor", Codigo).Rows.Count > 0
+    End Function
+
+    ''' <summary>
+    ''' The employee's name, "" when the code does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerNombreEmpleado(ByVal Codigo As Decimal) As String
+        Dim Tabla As CapaDatos.DsCamareros.CamarerosDataTable = LeerEmpleados("Codigo = @Valor", Codigo)
+        If Tabla.Rows.Count = 0 OrElse Tabla(0).IsNull("Nombre") Then Return ""
+        Return Tabla(0).Nombre
+    End Function
+
+    ''' <summary>
+    ''' The code of the employee whose wristband code is CodigoPulsera, 0 when none has it.
+    ''' </summary>
+    Public Shared Function BuscarEmpleadoPorPulsera(ByVal CodigoPulsera As String) As Decimal
+        If String.IsNullOrEmpty(CodigoPulsera) Then Return 0
+        Dim Tabla As CapaDatos.DsCamareros.CamarerosDataTable = LeerEmpleados("Codigo_Pulsera = @Valor", CodigoPulsera)
+        If Tabla.Rows.Count = 0 Then Return 0
+        Return Tabla(0).Codigo
+    End Function
+
+#End Region
+
 End Class

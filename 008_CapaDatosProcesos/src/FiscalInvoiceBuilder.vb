@@ -41,7 +41,7 @@ Partial Public Class FiscalInvoiceBuilder
             ' With refrescarCliente, the customer file is reloaded before validation. The header
             ' is overwritten too, so the sale itself keeps the corrected data.
             If refrescarCliente AndAlso documento.guc.Codigo_Cliente > 0 Then
-                Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.agkz(documento.guc.Codigo_Cliente)
+                Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.ObtenerCliente(documento.guc.Codigo_Cliente)
                 If cliente IsNot Nothing Then
                     tipoDocCliente = cliente.TipoDocumento_Cliente
                     nifCliente = cliente.Nif
@@ -64,7 +64,7 @@ Partial Public Class FiscalInvoiceBuilder
             ' Validation is then retried once.
             If participante.ValorID_Error <> "" Then
                 If refrescarCliente = False AndAlso documento.guc.Codigo_Cliente > 0 Then
-                    Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.agkz(documento.guc.Codigo_Cliente)
+                    Dim cliente As DsClientes.ClientesRow = CustomerMaintenance.ObtenerCliente(documento.guc.Codigo_Cliente)
                     If cliente IsNot Nothing Then
                         tipoDocCliente = cliente.TipoDocumento_Cliente
                         nifCliente = cliente.Nif

@@ -1779,7 +1779,7 @@ Partial Public Class Order2
       comanda.mhb.Num_Impresiones = 0
       comanda.mhb.QueHacerConDescuento = 0
       comanda.mhb.Tipo_Precio_Comanda = 0
-      comanda.mhb.NumeroReferenciaAnulaciones = SettingsHeaderValidator.blic()
+      comanda.mhb.NumeroReferenciaAnulaciones = SettingsHeaderValidator.SiguienteReferenciaAnulaciones()
       comanda.mhb.Tipo_Comanda_Weblink = 0
       comanda.mhb.IdWeblink = documento.guc.IdWeblink
       comanda.mhb.IdMarketplace = documento.guc.IdMarketplace
@@ -2464,7 +2464,7 @@ Partial Public Class Order2
       comanda.mhb.Total_Con_Propina = signo * documento.guc.Total_Con_Propina
       comanda.mhb.IVA_Incluido = documento.guc.IVA_Incluido
 
-      comanda.mhb.Num_Comanda_Cocina = SettingsHeaderValidator.blib()
+      comanda.mhb.Num_Comanda_Cocina = SettingsHeaderValidator.SiguienteNumeroCocina()
       comanda.mhb.Puntos_Obtenidos = 0
       comanda.mhb.Puntos_Regalo = 0
       comanda.mhb.Total_Bultos = signo * documento.guc.Numero_Articulos
@@ -2490,7 +2490,7 @@ Partial Public Class Order2
       comanda.mhb.Weblink = 0
       comanda.mhb.QueHacerConDescuento = 0
       comanda.mhb.Tipo_Precio_Comanda = 0
-      comanda.mhb.NumeroReferenciaAnulaciones = SettingsHeaderValidator.blic()
+      comanda.mhb.NumeroReferenciaAnulaciones = SettingsHeaderValidator.SiguienteReferenciaAnulaciones()
       comanda.mhb.Tipo_Comanda_Weblink = mhb.Tipo
       comanda.mhb.IdWeblink = 0
       comanda.mhb.IdMarketplace = ""

@@ -407,15 +407,15 @@ Partial Public Class OrderEntry
                                             creditNote.guc.Puntos_Acumulados = ClientEditor.agol(client.agok.Codigo, String.Empty)
                                         End If
                                     Else
-                                        Dim customer As CustomerMaintenance = CustomerMaintenance.agla(creditNote.guc.Codigo_Cliente)
+                                        Dim customer As CustomerMaintenance = CustomerMaintenance.LeerCliente(creditNote.guc.Codigo_Cliente)
                                         If customer IsNot Nothing AndAlso customer.HayDatos() Then
                                             If creditNote.guc.Total_Puntos <> 0D OrElse creditNote.guc.Total_Puntos_Regalo <> 0D Then
                                                 Dim customerPointsError As String = ""
-                                                If Not CustomerMaintenance.agju(customer.CustomerRow.Codigo, creditNote.guc.Total_Puntos - creditNote.guc.Total_Puntos_Regalo, _sessionDate, creditNote.guc.Terminal, customerPointsError) Then
+                                                If Not CustomerMaintenance.AnotarPuntos(customer.CustomerRow.Codigo, creditNote.guc.Total_Puntos - creditNote.guc.Total_Puntos_Regalo, _sessionDate, creditNote.guc.Terminal, customerPointsError) Then
                                                     MessageBoxError(Traducs.Traducs.Traduc(9391) & vbCrLf & customerPointsError, False, False)
                                                 End If
                                             End If
-                                            creditNote.guc.Puntos_Acumulados = CustomerMaintenance.agjs(customer.CustomerRow.Codigo, String.Empty)
+                                            creditNote.guc.Puntos_Acumulados = CustomerMaintenance.PuntosAcumulados(customer.CustomerRow.Codigo, String.Empty)
                                         End If
                                     End If
                                 End If

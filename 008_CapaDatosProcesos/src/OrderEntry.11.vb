@@ -584,7 +584,7 @@ Partial Public Class OrderEntry
 
                 ' mrf runs only when bcdm holds and no NumeroReferenciaAnulaciones is set.
                 If TpvAlQueTranferir.bcdm And (TpvAlQueTranferir.mhb.NumeroReferenciaAnulaciones <= 0) Then
-                    TpvAlQueTranferir.mrf(SettingsHeaderValidator.blic())
+                    TpvAlQueTranferir.mrf(SettingsHeaderValidator.SiguienteReferenciaAnulaciones())
                 End If
 
                 TpvAlQueTranferir.Grabar(False, True, True, True)

@@ -296,15 +296,15 @@ Partial Public Class OrderEntry
                         abono.guc.Puntos_Acumulados = ClientEditor.agol(Cliente.agok.Codigo, String.Empty)
                     End If
                 Else
-                    Dim Cliente As CustomerMaintenance = CustomerMaintenance.agla(abono.guc.Codigo_Cliente)
+                    Dim Cliente As CustomerMaintenance = CustomerMaintenance.LeerCliente(abono.guc.Codigo_Cliente)
                     If Cliente IsNot Nothing AndAlso Cliente.HayDatos() Then
                         If abono.guc.Total_Puntos <> 0 OrElse abono.guc.Total_Puntos_Regalo <> 0 Then
                             Dim errPuntos As String = ""
-                            If Not CustomerMaintenance.agju(Cliente.CustomerRow.Codigo, abono.guc.Total_Puntos - abono.guc.Total_Puntos_Regalo, _sessionDate, abono.guc.Terminal, errPuntos) Then
+                            If Not CustomerMaintenance.AnotarPuntos(Cliente.CustomerRow.Codigo, abono.guc.Total_Puntos - abono.guc.Total_Puntos_Regalo, _sessionDate, abono.guc.Terminal, errPuntos) Then
                                 MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
                             End If
                         End If
-                        abono.guc.Puntos_Acumulados = CustomerMaintenance.agjs(Cliente.CustomerRow.Codigo, String.Empty)
+                        abono.guc.Puntos_Acumulados = CustomerMaintenance.PuntosAcumulados(Cliente.CustomerRow.Codigo, String.Empty)
                     End If
                 End If
             End If

@@ -995,7 +995,7 @@ Partial Public Class PackageImporter
             objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
             Return True
 
-        ElseIf CustomerMaintenance.FindCustomers(objLinea.Codigo_Cliente, False, False).Length = 0 AndAlso objLinea.Codigo_Cliente <> 0 Then
+        ElseIf CustomerMaintenance.NombreCliente(objLinea.Codigo_Cliente, False, False).Length = 0 AndAlso objLinea.Codigo_Cliente <> 0 Then
 
             Mensaje = String.Format("{0}|{1}|Error ixverenndo albaran. Serie: {0} Numero: {1}. Cliente {2} inexistente", objLinea.Serie, objLinea.Num_Albaran, objLinea.Codigo_Cliente)
             objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)

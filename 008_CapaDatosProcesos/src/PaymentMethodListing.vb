@@ -304,7 +304,7 @@ Partial Public Class PaymentMethodListing
 
                 oImp.EscribirTexto(Par.Ralla)
                 StrWork1 = zFormatStr.sDecimal(DrCab.Empleado_Cierre, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
-                StrWork2 = zFormatStr.sString(EmployeeMaintenance.blej(DrCab.Empleado_Cierre), 30, zFormatStr.TipoAlineado.Izquierda)
+                StrWork2 = zFormatStr.sString(EmployeeMaintenance.ObtenerNombreEmpleado(DrCab.Empleado_Cierre), 30, zFormatStr.TipoAlineado.Izquierda)
                 oImp.EscribirTexto(StrWork1 & " " & StrWork2)
                 oImp.EscribirTexto(Par.Ralla)
 
@@ -339,7 +339,7 @@ Partial Public Class PaymentMethodListing
 
                 ' Pintamos el vendedor
                 StrWork1 = zFormatStr.sDecimal(DrCab.Empleado_Cierre, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
-                StrWork2 = zFormatStr.sString(EmployeeMaintenance.blej(DrCab.Empleado_Cierre), 30, zFormatStr.TipoAlineado.Izquierda)
+                StrWork2 = zFormatStr.sString(EmployeeMaintenance.ObtenerNombreEmpleado(DrCab.Empleado_Cierre), 30, zFormatStr.TipoAlineado.Izquierda)
                 oImp.EscribirTexto(StrWork1 & " " & StrWork2)
                 oImp.EscribirTexto(Par.Ralla)
             End If

@@ -326,7 +326,7 @@ Public Class SalesReports2
 							' note. A zero result skips the whole note, so none of its lines add
 							' to sales or commission.
 							If FamDec = -1 Then
-								FamDec = CustomerMaintenance.agmv(Vrac.Codigo_Cliente)
+								FamDec = CustomerMaintenance.ObtenerTipoCliente(Vrac.Codigo_Cliente)
 								If FamDec = 0 Then
 									Exit For
 								End If
@@ -477,7 +477,7 @@ Public Class SalesReports2
 
 						For Each Vrac In Vgb
 							If FamDec = -1 Then
-								FamDec = CustomerMaintenance.agmv(Vrac.Codigo_Cliente)
+								FamDec = CustomerMaintenance.ObtenerTipoCliente(Vrac.Codigo_Cliente)
 								If FamDec = 0 Then
 									Exit For
 								End If

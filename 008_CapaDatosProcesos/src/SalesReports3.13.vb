@@ -178,7 +178,7 @@ Partial Public Class SalesReports3
                                     ' WaiterPermissions.ObtenerEmpleadoActual is printed instead.
                                     If rGen.Numerico3 = 0 Then
                                         Dim EmpNumerico As Decimal = WaiterPermissions.ObtenerEmpleadoActual()
-                                        Dim DescripcionEmpleado As String = EmployeeMaintenance.CompanyNameResolver(EmpNumerico)
+                                        Dim DescripcionEmpleado As String = EmployeeMaintenance.ObtenerNombreEmpleado(EmpNumerico)
                                         Impresion.EscribirTexto("   Emp.Cierre " & EmpNumerico & " " & DescripcionEmpleado)
                                     Else
                                         Impresion.EscribirTexto("   Emp.Cierre " & rGen.Numerico3 & " " & rGen.Cadena7)
@@ -216,7 +216,7 @@ Partial Public Class SalesReports3
                                 For Each rGen In dRowsTemp
                                     If rGen.Numerico3 = 0 Then
                                         Dim EmpNumerico As Decimal = WaiterPermissions.ObtenerEmpleadoActual()
-                                        Dim DescripcionEmpleado As String = EmployeeMaintenance.CompanyNameResolver(EmpNumerico)
+                                        Dim DescripcionEmpleado As String = EmployeeMaintenance.ObtenerNombreEmpleado(EmpNumerico)
                                         Impresion.EscribirTexto("   Emp.Cierre " & EmpNumerico & " " & DescripcionEmpleado)
                                     Else
                                         Impresion.EscribirTexto("   Emp.Cierre " & rGen.Numerico3 & " " & rGen.Cadena7)
@@ -301,7 +301,7 @@ Partial Public Class SalesReports3
                     For Each rGen In dRowsTemp
                         If rGen.Numerico3 = 0 Then
                             Dim EmpNumerico As Decimal = WaiterPermissions.ObtenerEmpleadoActual()
-                            Dim DescripcionEmpleado As String = EmployeeMaintenance.CompanyNameResolver(EmpNumerico)
+                            Dim DescripcionEmpleado As String = EmployeeMaintenance.ObtenerNombreEmpleado(EmpNumerico)
                             Impresion.EscribirTexto("   Emp.Cierre " & EmpNumerico & " " & DescripcionEmpleado)
                         Else
                             Impresion.EscribirTexto("   Emp.Cierre " & rGen.Numerico3 & " " & rGen.Cadena7)

@@ -137,7 +137,7 @@ Partial Public Class SalesReports3
 
 
                     End If
-                    StrNombreCliente = CustomerMaintenance.FindCustomers(Drow.Codigo_Cliente, False, False)
+                    StrNombreCliente = CustomerMaintenance.NombreCliente(Drow.Codigo_Cliente, False, False)
                     StrFecha = sString(Drow.Codigo_Cliente.ToString() & " " & StrNombreCliente, pVar.Ancho, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
 
                     pImpreso.EscribirTexto(StrFecha)
@@ -306,7 +306,7 @@ Partial Public Class SalesReports3
                     mStrNumerosTerm = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(dr.Terminal)
                     Dim mStrNombreEmpleado As String
 
-                    mStrNombreEmpleado = EmployeeMaintenance.CompanyNameResolver(SBDr.Empleado)
+                    mStrNombreEmpleado = EmployeeMaintenance.ObtenerNombreEmpleado(SBDr.Empleado)
 
                     ListingTable.AddListingRow(mintLineasSub, dr.Fecha, dr.Terminal, dr.Num_Concepto, dr.FormaPago, SBDr.Importe, SBDr.Cod_Cliente, SBDr.Empleado, 0, 0, 0, 0, 0, 0, 0, 0, 0, dr.Concepto, SBDr.Num_Documento, SBDr.Descripcion, mStrNombreFiscal, SBDr.DescripcionFP, mStrNumerosTerm, mStrNombreEmpleado, "", "", "")
                 Next

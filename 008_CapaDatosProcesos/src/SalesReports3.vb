@@ -271,7 +271,7 @@ Partial Public Class SalesReports3
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
 					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.sinDecimales, , True, , 6, TipoAlineado.Izquierda)
-					Textos2 = sString(EmployeeMaintenance.CompanyNameResolver(FilaCabecera.Empleado_Cierre), 30)
+					Textos2 = sString(EmployeeMaintenance.ObtenerNombreEmpleado(FilaCabecera.Empleado_Cierre), 30)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 
 					Imp.EscribirTexto(VarTrabajo.Ralla)
@@ -321,7 +321,7 @@ Partial Public Class SalesReports3
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
 					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.sinDecimales, , True, , 6, TipoAlineado.Izquierda)
-					Textos2 = sString(EmployeeMaintenance.CompanyNameResolver(FilaCabecera.Empleado_Cierre), 30, TipoAlineado.Izquierda)
+					Textos2 = sString(EmployeeMaintenance.ObtenerNombreEmpleado(FilaCabecera.Empleado_Cierre), 30, TipoAlineado.Izquierda)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 

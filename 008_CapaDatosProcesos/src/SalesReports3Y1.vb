@@ -506,7 +506,7 @@ Partial Public Class SalesReports3
                 secuenciaWT = secuenciaWT + 1
 
                 Dim iFindEmpl As String
-                iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T1)
+                iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T1)
 
                 azda.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
@@ -518,7 +518,7 @@ Partial Public Class SalesReports3
                           0, 0, 0, 0, 0)
 
                 secuenciaWT = secuenciaWT + 1
-                iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T2)
+                iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T2)
                 azda.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 2, s_Caja_Arqueo.Empleado_Cierre_T2, _
@@ -530,7 +530,7 @@ Partial Public Class SalesReports3
 
 
                 secuenciaWT = secuenciaWT + 1
-                iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T3)
+                iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T3)
                 azda.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 3, s_Caja_Arqueo.Empleado_Cierre_T3, _
@@ -542,7 +542,7 @@ Partial Public Class SalesReports3
 
 
                 secuenciaWT = secuenciaWT + 1
-                iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T4)
+                iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T4)
                 azda.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 4, s_Caja_Arqueo.Empleado_Cierre_T4, _
@@ -554,7 +554,7 @@ Partial Public Class SalesReports3
 
 
                 secuenciaWT = secuenciaWT + 1
-                iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T5)
+                iFindEmpl = EmployeeMaintenance.ObtenerNombreEmpleado(s_Caja_Arqueo.Empleado_Cierre_T5)
                 azda.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 5, s_Caja_Arqueo.Empleado_Cierre_T5, _

@@ -97,12 +97,12 @@ Partial Public Class SettingsHeaderValidator
             End If
         End If
 
-        ' Only switching the option off can be refused, and only while aiwm returns True.
+        ' Only switching the option off can be refused, and only while HayNumerosDeSerie returns True.
         ' Switching it on is never blocked here.
-        If columna.ColumnName = "Activar_NumerosDeSerie" AndAlso Not SystemSettings.Activar_NumerosDeSerie AndAlso aiwm() Then msgError = Traduc(8258)
+        If columna.ColumnName = "Activar_NumerosDeSerie" AndAlso Not SystemSettings.Activar_NumerosDeSerie AndAlso HayNumerosDeSerie() Then msgError = Traduc(8258)
 
-        ' As above, only switching traceability off is refused, here while aiwl returns True.
-        If columna.ColumnName = "Activar_Trazabilidad" AndAlso Not SystemSettings.Activar_Trazabilidad AndAlso aiwl() Then msgError = Traduc(8260)
+        ' As above, only switching traceability off is refused, here while HayLotes returns True.
+        If columna.ColumnName = "Activar_Trazabilidad" AndAlso Not SystemSettings.Activar_Trazabilidad AndAlso HayLotes() Then msgError = Traduc(8260)
 
         ' A printer value of 0 or less means none and skips the lookup. The three printer columns
         ' share the same rule and message.
@@ -172,8 +172,8 @@ Partial Public Class SettingsHeaderValidator
     ''' </summary>
     Protected Overrides Sub ValoresInicialesCabecera(ByRef valoresIniciales As DataRow)
         SystemSettings.Opciones_NumeracionInformes = 0
-        SystemSettings.NuevaNumeracionInformes = ReportNumberingDefaults.bjtd
-        SystemSettings.NuevaConfigInformes = ReportConfigDefaults.bjtd
+        SystemSettings.NuevaNumeracionInformes = (New SyncOptionsB).Label
+        SystemSettings.NuevaConfigInformes = (New SyncOptionsA).Label
         SystemSettings.Sincronizacion_Activar = False
         SystemSettings.Sincronizacion_IDBaseDatos = ""
         SystemSettings.Sincronizacion_IPAgenteRemoto = ""
@@ -502,5 +502,59 @@ Partial Public Class SettingsHeaderValidator
 
         End If
     End Sub
+
+    ''' <summary>
+    ''' True while some article holds serial numbers, so the option cannot be switched off.
+    ''' </summary>
+    Private Shared Function HayNumerosDeSerie() As Boolean
+        Using ta As New CapaUtil.zTableAdapter
+            Return CInt(ta.EjecutarEscalar("SELECT COUNT(*) FROM NSerie_Lineas")) > 0
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' True while some article holds lots, so traceability cannot be switched off.
+    ''' </summary>
+    Private Shared Function HayLotes() As Boolean
+        Using ta As New CapaUtil.zTableAdapter
+            Return CInt(ta.EjecutarEscalar("SELECT COUNT(*) FROM Lotes_Lineas")) > 0
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' Takes the next value of a counter kept in the general parameters: the record is read with
+    ''' its lock, the counter goes up by one and is saved. 0 when the record cannot be read.
+    ''' </summary>
+    Private Shared Function SiguienteContador(ByVal Incrementar As Func(Of CapaDatos.DsParamGenerales.ParamGeneralesRow, Decimal)) As Decimal
+        Dim Parametros As New SettingsHeaderValidator
+        If Not Parametros.LeerConBloqueo(False, 1) Then Return 0
+        Dim Numero As Decimal = Incrementar(Parametros.SystemSettings)
+        Parametros.Grabar(False, True, True, True)
+        Return Numero
+    End Function
+
+    ''' <summary>
+    ''' The next reference number for cancellations.
+    ''' </summary>
+    Public Shared Function SiguienteReferenciaAnulaciones() As Decimal
+        Return SiguienteContador(Function(Fila)
+                                     Fila.NumeroReferenciaAnulaciones = If(Fila.IsNull("NumeroReferenciaAnulaciones"), 0, Fila.NumeroReferenciaAnulaciones) + 1
+                                     Return Fila.NumeroReferenciaAnulaciones
+                                 End Function)
+    End Function
+
+    ''' <summary>
+    ''' The next kitchen order number. It starts again at 1 once it no longer fits in
+    ''' Digitos_Numero_Cocina digits.
+    ''' </summary>
+    Public Shared Function SiguienteNumeroCocina() As Decimal
+        Return SiguienteContador(Function(Fila)
+                                     Dim Numero As Decimal = If(Fila.IsNull("Numero_Cocina"), 0, Fila.Numero_Cocina) + 1
+                                     Dim Digitos As Integer = If(Fila.IsNull("Digitos_Numero_Cocina"), 0, CInt(Fila.Digitos_Numero_Cocina))
+                                     If Digitos > 0 AndAlso Numero >= CDec(Math.Pow(10, Digitos)) Then Numero = 1
+                                     Fila.Numero_Cocina = Numero
+                                     Return Numero
+                                 End Function)
+    End Function
 
 End Class

@@ -206,7 +206,7 @@ Partial Public Class TicketCodeParser
                 Else
                     monthText = "00"
                 End If
-                If cardType = CardPaymentService.CardTransactionState.TC AndAlso CInt(monthText) <> CInt(CustomerMaintenance.agmi(CDec(primaryId))) Then
+                If cardType = CardPaymentService.CardTransactionState.TC AndAlso CInt(monthText) <> CInt(CustomerMaintenance.MesCaducidadTarjeta(CDec(primaryId))) Then
                     errorMessage = Traducs.Traducs.Traduc(17579)
                     Return False
                 End If
@@ -286,7 +286,7 @@ Partial Public Class TicketCodeParser
                 ' looked up only when no employee id above 0 is found. If neither lookup matches,
                 ' no id is set and the method still returns True.
                 Dim personCode As String = code.Substring(1, code.Length - 1)
-                Dim employeeId As Decimal = EmployeeMaintenance.ahwg(personCode)
+                Dim employeeId As Decimal = EmployeeMaintenance.BuscarEmpleadoPorPulsera(personCode)
                 If employeeId > 0 Then
                     primaryId = CInt(employeeId)
                     sourceKind = CodeSourceKind.Keyboard

@@ -310,7 +310,7 @@ Partial Public Class DeliveryNoteInvoicer
                 docActu.guc.Puntos_Acumulados = aigx(cliente.CustomerRow.Codigo, docActu.guc.Total_Puntos, docActu.guc.Total_Puntos_Regalo, docActu.guc.Terminal, docActu.guc.Fecha, Error_Puntos)
                 If Error_Puntos <> "" Then errores = errores & Error_Puntos
 
-                CustomerMaintenance.agna(docActu.guc.Codigo_Cliente, "")
+                CustomerMaintenance.PuntosAcumulados(docActu.guc.Codigo_Cliente, "")
 
             Else
                 'lo recorremos para obtener los subclientes que contiene el mismo cliente
@@ -453,7 +453,7 @@ Partial Public Class DeliveryNoteInvoicer
                 cliente.Grabar(False, True, True, True)
                 docActu.gwp()
 
-                CustomerMaintenance.agna(docActu.guc.Codigo_Cliente, "")
+                CustomerMaintenance.PuntosAcumulados(docActu.guc.Codigo_Cliente, "")
 
             End If
         Next 'Next de lista de clientes
