@@ -3727,6 +3727,24 @@ CREATE TABLE [dbo].[Departamentos] (
 )
 GO
 
+CREATE TABLE [dbo].[DepartamentosTerminales_Cabecera] (
+    [Terminal] decimal(5, 0) NOT NULL,
+    CONSTRAINT [PK_DepartamentosTerminales_Cabecera] PRIMARY KEY ([Terminal])
+)
+GO
+
+CREATE TABLE [dbo].[DepartamentosTerminales_Lineas] (
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Departamento] decimal(6, 0) NULL,
+    [Descripcion_Departamento] varchar(255) NULL,
+    [Serie_Destino] varchar(10) NULL,
+    [Terminal_Destino] decimal(5, 0) NULL,
+    [Nombre_Terminal] varchar(255) NULL,
+    CONSTRAINT [PK_DepartamentosTerminales_Lineas] PRIMARY KEY ([Terminal], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Departamentos_Idiomas_Vending] (
     [Departamento] decimal(3, 0) NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -7063,6 +7081,55 @@ CREATE TABLE [dbo].[SegundaPantallaPresentacion] (
 )
 GO
 
+CREATE TABLE [dbo].[SalonesTipoPrecio] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Turno] decimal(3, 0) NULL,
+    [Tipo_Precio] decimal(1, 0) NULL,
+    [Hora_Feliz] bit NULL,
+    CONSTRAINT [PK_SalonesTipoPrecio] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[SalonesPlusApertura] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NULL,
+    [Unidades] decimal(18, 2) NULL,
+    [Precio] decimal(18, 2) NULL,
+    [Aplicar_Precio_Turno] bit NULL,
+    CONSTRAINT [PK_SalonesPlusApertura] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[SalonesAperturaPax] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NULL,
+    [Unidades] decimal(18, 2) NULL,
+    [Precio] decimal(18, 2) NULL,
+    [Aplicar_Precio_Turno] bit NULL,
+    CONSTRAINT [PK_SalonesAperturaPax] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[SalonesNiveles] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Nivel] decimal(3, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_SalonesNiveles] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[SalonesRangoMesas] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Mesa] decimal(6, 0) NULL,
+    CONSTRAINT [PK_SalonesRangoMesas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Series] (
     [Serie] varchar(255) NOT NULL,
     [Descripcion] varchar(255) NULL,
@@ -7695,10 +7762,11 @@ GO
 
 CREATE TABLE [dbo].[TerminalesTipoPrecio] (
     [Codigo] decimal(5, 0) NOT NULL,
-    [Turno] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Turno] decimal(3, 0) NULL,
     [Tipo_Precio] decimal(1, 0) NULL,
     [Hora_Feliz] bit NULL,
-    CONSTRAINT [PK_TerminalesTipoPrecio] PRIMARY KEY ([Codigo], [Turno])
+    CONSTRAINT [PK_TerminalesTipoPrecio] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
 
@@ -8507,6 +8575,22 @@ CREATE TABLE [dbo].[Tratamientos_Lineas] (
     [PVP4] decimal(14, 5) NULL,
     [PVP5] decimal(14, 5) NULL,
     CONSTRAINT [PK_Tratamientos_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Turnos] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Turnos] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Turnos_CajonTerminales] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Terminal] decimal(5, 0) NULL,
+    [Impresora_Cajon] decimal(2, 0) NULL,
+    CONSTRAINT [PK_Turnos_CajonTerminales] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
 

@@ -48,7 +48,7 @@ Partial Public Class ArticleImporter3
 
             'GENERO LOS DATOS MAESTROS DEL SALON
             salones.Nuevo(fats.CampoCodigo(1))
-            With salones.ajnn
+            With salones.DatosSalon
                 .Descripcion = fats.CampoString(2)
                 .Mesa_Inicial = fats.CampoDecimal(5)
                 .Mesa_Final = fats.CampoDecimal(6)
@@ -123,10 +123,10 @@ Partial Public Class ArticleImporter3
                 End If
             Next
             'GRABO ANTES DE DETECTAR ERRORES EN RELACIONES POSTERIORES
-            salones.ajnn.Recargo = 0
-            salones.ajnn.Usar_Solo_Mesas_Rango = False
-            salones.ajnn.Entrada_Por_Neveles = False
-            salones.ajnn.Visualizacion_Por_Niveles = False
+            salones.DatosSalon.Recargo = 0
+            salones.DatosSalon.Usar_Solo_Mesas_Rango = False
+            salones.DatosSalon.Entrada_Por_Neveles = False
+            salones.DatosSalon.Visualizacion_Por_Niveles = False
             If Not salones.Grabar(False, True, True, True) Then
                 ' Only this error text triggers the retry, so the wording in CadenaExcepcion must
                 ' keep containing "SOLAPAMIENTO CON OTROS SALONES". Any other failure is only
@@ -137,8 +137,8 @@ Partial Public Class ArticleImporter3
                     aitr("Solapamiento en el salon " & fats.CampoCodigo(1) & " rango cambiado a Mesa Inicial 0, Mesa Final 0", 1)
                     ' There is a single retry with range 0 to 0. If the second save also fails,
                     ' that is logged and the salon is not created.
-                    salones.ajnn.Mesa_Inicial = 0
-                    salones.ajnn.Mesa_Final = 0
+                    salones.DatosSalon.Mesa_Inicial = 0
+                    salones.DatosSalon.Mesa_Final = 0
                     If Not salones.Grabar(False, True, True, True) Then
                         aitr("Salon " & fats.CampoCodigo(1) & " no generado." & salones.CadenaExcepcion, 2)
                     End If
@@ -152,7 +152,7 @@ Partial Public Class ArticleImporter3
             _progressCallback?.Invoke("Importando Salon Genérico ...")
             'Salón Genérico
             salones.Nuevo(99)
-            With salones.ajnn
+            With salones.DatosSalon
                 .Descripcion = "Genérico"
                 .Mesa_Inicial = 0
                 .Mesa_Final = 0

@@ -293,7 +293,7 @@ Partial Public Class SalesReports
             Dim RwALMACEN As DataRow
 
             Dim tblSalon As New DataTable
-            tblSalon = SalonLookup.bljw()
+            tblSalon = SalonLookup.TablaSalones()
             Dim RwSalon As DataRow
 
 

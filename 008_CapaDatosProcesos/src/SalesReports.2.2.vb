@@ -154,7 +154,7 @@ Partial Public Class SalesReports
                             ' When the period has no positive rate, no row is written.
                             If ivaAux(0) > 0 OrElse ivaAux(1) > 0 OrElse ivaAux(2) > 0 Then
 
-                                CodigoTurno = ShiftDescriber.akkv(dbAux)
+                                CodigoTurno = ShiftDescriber.GetShiftDescription(dbAux)
                                 ' The day name follows the current culture, with its first letter
                                 ' capitalized.
                                 DiaSemana = Traducs.Traducs.PrimeraEnMayusculas(dtArray(conDia).ToString("dddd"))
@@ -220,7 +220,7 @@ Partial Public Class SalesReports
 
                     If ivaAux(0) > 0 OrElse ivaAux(1) > 0 OrElse ivaAux(2) > 0 Then
 
-                        CodigoTurno = ShiftDescriber.akkv(dbAux)
+                        CodigoTurno = ShiftDescriber.GetShiftDescription(dbAux)
                         DiaSemana = Traducs.Traducs.PrimeraEnMayusculas(dtArray(conDia).ToString("dddd"))
 
                         dtDatos.aecq(contadorDto, dtArray(conDia), dbAux, DiaSemana, CodigoTurno, TotalSinIva, ContadorDocumentos, TotalDocumento,

@@ -335,7 +335,7 @@ Partial Public Class SalesReports3
                         ReDim Preserve DtoSalones(CuantosSalones)
                     End If
                     Salones(CuantosSalones) = SalonAnterior
-                    DtoSalones(CuantosSalones) = SalonLookup.bljx(CDec(SalonAnterior))
+                    DtoSalones(CuantosSalones) = SalonLookup.GetSalonName(CDec(SalonAnterior))
                 End If
 
             Next

@@ -23,6 +23,12 @@ Partial Public Class DsTerminales
 
     Private tableTerminales_ExtraParams As Terminales_ExtraParamsDataTable
 
+    Private relationFK_TerminalesEmpleados_Terminales As Global.System.Data.DataRelation
+
+    Private relationFK_Terminales_HoraFeliz_Terminales As Global.System.Data.DataRelation
+
+    Private relationFK_Terminales_Impresoras_Auxiliares_Terminales As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -178,6 +184,9 @@ Partial Public Class DsTerminales
                 Me.tableTerminales_ExtraParams.InitVars
             End If
         End If
+        Me.relationFK_TerminalesEmpleados_Terminales = Me.Relations("FK_TerminalesEmpleados_Terminales")
+        Me.relationFK_Terminales_HoraFeliz_Terminales = Me.Relations("FK_Terminales_HoraFeliz_Terminales")
+        Me.relationFK_Terminales_Impresoras_Auxiliares_Terminales = Me.Relations("FK_Terminales_Impresoras_Auxiliares_Terminales")
     End Sub
 
     Private Sub InitClass()
@@ -202,6 +211,12 @@ Partial Public Class DsTerminales
         MyBase.Tables.Add(Me.tableTerminalesBloqueosAperturaCaja)
         Me.tableTerminales_ExtraParams = New Terminales_ExtraParamsDataTable()
         MyBase.Tables.Add(Me.tableTerminales_ExtraParams)
+        Me.relationFK_TerminalesEmpleados_Terminales = New Global.System.Data.DataRelation("FK_TerminalesEmpleados_Terminales", New Global.System.Data.DataColumn() {Me.tableTerminales.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableTerminalesEmpleados.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_TerminalesEmpleados_Terminales)
+        Me.relationFK_Terminales_HoraFeliz_Terminales = New Global.System.Data.DataRelation("FK_Terminales_HoraFeliz_Terminales", New Global.System.Data.DataColumn() {Me.tableTerminales.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableTerminales_HoraFeliz.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_Terminales_HoraFeliz_Terminales)
+        Me.relationFK_Terminales_Impresoras_Auxiliares_Terminales = New Global.System.Data.DataRelation("FK_Terminales_Impresoras_Auxiliares_Terminales", New Global.System.Data.DataColumn() {Me.tableTerminales.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableTerminales_Impresoras_Auxiliares.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_Terminales_Impresoras_Auxiliares_Terminales)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -6249,6 +6264,8 @@ Partial Public Class DsTerminales
 
         Private columnCodigo As Global.System.Data.DataColumn
 
+        Private columnLinea As Global.System.Data.DataColumn
+
         Private columnTurno As Global.System.Data.DataColumn
 
         Private columnTipo_Precio As Global.System.Data.DataColumn
@@ -6282,6 +6299,12 @@ Partial Public Class DsTerminales
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
             End Get
         End Property
 
@@ -6328,16 +6351,16 @@ Partial Public Class DsTerminales
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddTerminalesTipoPrecioRow(ByVal Codigo As Decimal, ByVal Turno As Decimal, ByVal Tipo_Precio As Decimal, ByVal Hora_Feliz As Boolean) As TerminalesTipoPrecioRow
+        Public Overloads Function AddTerminalesTipoPrecioRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Turno As Decimal, ByVal Tipo_Precio As Decimal, ByVal Hora_Feliz As Boolean) As TerminalesTipoPrecioRow
             Dim rowTerminalesTipoPrecioRow As TerminalesTipoPrecioRow = CType(Me.NewRow,TerminalesTipoPrecioRow)
-            Dim columnValuesArray() As Object = New Object() {Codigo, Turno, Tipo_Precio, Hora_Feliz}
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Turno, Tipo_Precio, Hora_Feliz}
             rowTerminalesTipoPrecioRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowTerminalesTipoPrecioRow)
             Return rowTerminalesTipoPrecioRow
         End Function
 
-        Public Function FindByCodigoTurno(ByVal Codigo As Decimal, ByVal Turno As Decimal) As TerminalesTipoPrecioRow
-            Return CType(Me.Rows.Find(New Object() {Codigo, Turno}),TerminalesTipoPrecioRow)
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As TerminalesTipoPrecioRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),TerminalesTipoPrecioRow)
         End Function
 
         Public Overrides Function Clone() As Global.System.Data.DataTable
@@ -6352,6 +6375,7 @@ Partial Public Class DsTerminales
 
         Friend Sub InitVars()
             Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
             Me.columnTurno = MyBase.Columns("Turno")
             Me.columnTipo_Precio = MyBase.Columns("Tipo_Precio")
             Me.columnHora_Feliz = MyBase.Columns("Hora_Feliz")
@@ -6360,15 +6384,17 @@ Partial Public Class DsTerminales
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
             Me.columnTurno = New Global.System.Data.DataColumn("Turno", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTurno)
             Me.columnTipo_Precio = New Global.System.Data.DataColumn("Tipo_Precio", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnTipo_Precio)
             Me.columnHora_Feliz = New Global.System.Data.DataColumn("Hora_Feliz", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnHora_Feliz)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnTurno}, true))
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
             Me.columnCodigo.AllowDBNull = false
-            Me.columnTurno.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
         End Sub
 
         Public Function NewTerminalesTipoPrecioRow() As TerminalesTipoPrecioRow
@@ -6431,6 +6457,19 @@ Partial Public Class DsTerminales
             End Set
         End Property
 
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTerminalesTipoPrecio.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'TerminalesTipoPrecio' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTerminalesTipoPrecio.LineaColumn) = value
+            End Set
+        End Property
+
         Public Property Turno() As Decimal
             Get
                 Try 
@@ -6469,6 +6508,14 @@ Partial Public Class DsTerminales
                 Me(Me.tableTerminalesTipoPrecio.Hora_FelizColumn) = value
             End Set
         End Property
+
+        Public Function IsTurnoNull() As Boolean
+            Return Me.IsNull(Me.tableTerminalesTipoPrecio.TurnoColumn)
+        End Function
+
+        Public Sub SetTurnoNull()
+            Me(Me.tableTerminalesTipoPrecio.TurnoColumn) = Global.System.Convert.DBNull
+        End Sub
 
         Public Function IsTipo_PrecioNull() As Boolean
             Return Me.IsNull(Me.tableTerminalesTipoPrecio.Tipo_PrecioColumn)
