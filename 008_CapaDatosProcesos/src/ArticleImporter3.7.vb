@@ -54,7 +54,7 @@ Partial Public Class ArticleImporter3
             Next
             ' Shifts are loaded once and reused for every terminal's price rows.
             adaptador.Fill(turnos, "Codigo,Descripcion", "Turnos", "", "", False, True, "")
-            SettingsSeeder.atnx()
+            SettingsSeeder.SeedDefaults()
             aitr("--- TERMINALES ---", 1)
             Dim filasTerminales() As DataRow = tablaTerminales.Select()
             For indice = 0 To filasTerminales.Length - 1

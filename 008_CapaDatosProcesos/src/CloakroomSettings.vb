@@ -30,4 +30,9 @@ Partial Public Class CloakroomSettings
     ''' </summary>
     Public Delegate Sub CheckHandler(Obj As CloakroomSettings, ByRef CreditoLineaActual As Boolean)
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If mdtConfigGuardarropas IsNot Nothing Then mdtConfigGuardarropas.Dispose()
+        If mObjDatos IsNot Nothing Then mObjDatos.Dispose()
+    End Sub
+
 End Class

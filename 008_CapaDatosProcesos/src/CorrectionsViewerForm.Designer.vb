@@ -65,7 +65,7 @@ Partial Class CorrectionsViewerForm
         Me.BarcodeControl.ByteNumber = 0
         Me.BarcodeControl.Caption = "123"
         Me.BarcodeControl.CCData = "991234-abcd"
-        Me.BarcodeControl.CodeType = AbcnetDualLib.AbcnetDual.bCode.QR
+        Me.BarcodeControl.CodeType = AbcnetDualLib.AbcnetDual.bCode.eQRCode
         Me.BarcodeControl.CodeTypeValue = 86
         Me.BarcodeControl.Columns = 0
         Me.BarcodeControl.DefResolution = 96

@@ -185,4 +185,13 @@ Partial Public Class DesignSelectionForm
 
     End Sub
 
+    ''' <summary>
+    ''' Adds to Lista the names of the saved designs of the mask's group.
+    ''' </summary>
+    Private Sub LoadDesigns(ByVal Lista As ListBox, ByVal Mascara As enumMascaraNombreDisenyo)
+        For Each Nombre As String In ListaNombresDisenyosGuardados(Mascara)
+            Lista.Items.Add(Nombre)
+        Next
+    End Sub
+
 End Class

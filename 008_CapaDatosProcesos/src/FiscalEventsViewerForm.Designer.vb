@@ -192,7 +192,7 @@ Partial Class FiscalEventsViewerForm
         Me.BarcodeGenerator.ByteNumber = 0
         Me.BarcodeGenerator.Caption = "123"
         Me.BarcodeGenerator.CCData = "991234-abcd"
-        Me.BarcodeGenerator.CodeType = AbcnetDualLib.AbcnetDual.bCode.BAR
+        Me.BarcodeGenerator.CodeType = AbcnetDualLib.AbcnetDual.bCode.eQRCode
         Me.BarcodeGenerator.CodeTypeValue = 86
         Me.BarcodeGenerator.Columns = 0
         Me.BarcodeGenerator.DefResolution = 96

@@ -11,4 +11,10 @@ Partial Public Class MaxiScreenForm : Implements IDisposable
     Private _advance As Boolean
     Private _disposed As Boolean
 
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _disposed Then Return
+        If _dataSet IsNot Nothing Then _dataSet.Dispose()
+        _disposed = True
+    End Sub
+
 End Class

@@ -20,6 +20,16 @@ Partial Public Class SettingsSeeder
 #Region "Métodos Públicos"
 
     ''' <summary>
+    ''' Creates whatever is missing of the initial configuration: the general parameters, the
+    ''' default employee and the default terminal.
+    ''' </summary>
+    Public Shared Sub SeedDefaults()
+        CrearConfiguracionGeneral(False)
+        CrearEmpleadoPorDefecto()
+        CrearTerminalPorDefecto()
+    End Sub
+
+    ''' <summary>
     ''' Crear registros configuración inicial
     ''' </summary>
     Private Shared Sub CrearConfiguracionGeneral(ByVal pbNuevoIdSincronizacion As Boolean)
@@ -504,6 +514,15 @@ Partial Public Class SettingsSeeder
 #End Region
 
 #Region "Métodos Privados"
+
+    ''' <summary>
+    ''' Saves a record; a failed save is noted in msTextoDebug with the record's description.
+    ''' </summary>
+    Private Shared Sub GrabarRegistro(ByVal Registro As zMantenimiento, ByVal Descripcion As String)
+        If Not Registro.Grabar(False, True, True, True) Then
+            msTextoDebug &= Descripcion & ": " & Registro.CadenaExcepcion & vbCrLf
+        End If
+    End Sub
 
     ''' <summary>
     ''' Crear registro de Terminal Por Defecto

@@ -18,6 +18,12 @@ namespace Infragistics.Win.Misc
         public UIElementBorderStyle BorderStyleInner { get; set; }
         public UIElementBorderStyle BorderStyleOuter { get; set; }
         public bool WrapText { get; set; } = true;
+        /// <summary>Horizontal and vertical space between the border and the text.</summary>
+        public new System.Drawing.Size Padding
+        {
+            get { return new System.Drawing.Size(base.Padding.Left, base.Padding.Top); }
+            set { base.Padding = new System.Windows.Forms.Padding(value.Width, value.Height, value.Width, value.Height); }
+        }
 
         private void ApplyAlignment()
         {

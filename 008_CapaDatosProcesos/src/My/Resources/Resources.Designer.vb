@@ -203,5 +203,12 @@ Namespace My.Resources
             End Get
         End Property
         
+
+        Friend ReadOnly Property onlybooking_Transparent() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = ResourceManager.GetObject("onlybooking_Transparent", resourceCulture)
+                Return CType(obj, System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
