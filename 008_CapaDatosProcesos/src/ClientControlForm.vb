@@ -32,6 +32,11 @@ Partial Public Class ClientControlForm
 
     Dim vClsRestAsigFiltros As zClsFoco
 
+    ''' <summary>
+    ''' The customer shown, read and saved through ClientsDataSet.
+    ''' </summary>
+    Private RMtoDat As New CustomerMaintenance(False, False, False, False, False)
+
 
     ''' <summary>
     ''' Opens the customer form for one record and returns results through the ByRef arguments. "M"
@@ -54,10 +59,10 @@ Partial Public Class ClientControlForm
         Me.RMtoDat.AutoNuevoenVisto = True
         ' Either condition is enough to allow new records; neither one clears Nuevo.
         If AppConfiguration.Administrador() Then
-            Me.RMtoDat.Nuevo = True
+            Me.RMtoDat.PermitirAltas = True
         End If
         If AppConfiguration.IsPackageFeatureEnabled() Then
-            Me.RMtoDat.Nuevo = True
+            Me.RMtoDat.PermitirAltas = True
         End If
 
         ' In unified mode the card button moves up from y=108 to y=96 to make room for the copy
@@ -86,7 +91,7 @@ Partial Public Class ClientControlForm
         If vTipoNuevaEdicion = "M" Then
             ' The customer must be found first; if it is not, the form is never shown and nothing
             ' is locked.
-            If Not GeneralCarglme.Situar_Clientes(ElCodigoRecuperar) Then  'Situarme en el cliente que quiero editar
+            If Not CustomerMaintenance.ExisteCliente(ElCodigoRecuperar) Then  'Situarme en el cliente que quiero editar
                 zInterCU.MessageBoxOk(Traduc(6474), MessageBoxIcon.Exclamation, MessageBoxStyles.EstiloBasico.SoloBotonSalir, 0, False)
                 Exit Sub
             End If
@@ -121,12 +126,12 @@ Partial Public Class ClientControlForm
                 ' Defaults for a new customer: payment method 1, and the caller data goes to the
                 ' landline when vCD_Tipo is 1 or to the mobile when it is 2. Any other vCD_Tipo,
                 ' including the default 0, leaves both phones empty.
-                Me.RMtoDat.rCampos.Forma_Pago = 1
+                Me.RMtoDat.CustomerRow.Forma_Pago = 1
                 If vCD_Tipo = 1 Then
-                    Me.RMtoDat.rCampos.Tel_Fijo = DatosLlamada
+                    Me.RMtoDat.CustomerRow.Tel_Fijo = DatosLlamada
                 End If
                 If vCD_Tipo = 2 Then
-                    Me.RMtoDat.rCampos.Tel_Movil = DatosLlamada
+                    Me.RMtoDat.CustomerRow.Tel_Movil = DatosLlamada
                 End If
             End If
         End If
@@ -268,6 +273,18 @@ Partial Public Class ClientControlForm
     ''' Turns band 0 into a single-record card: shows only the columns listed in vTexto, translates
     ''' their captions, orders them and attaches the document-type and country drop-downs.
     ''' </summary>
+    ''' <summary>
+    ''' Gives the customers grid its read layout. False when the layout cannot be applied.
+    ''' </summary>
+    Private Function AsignarLayoutLectura() As Boolean
+        Try
+            Me.ClientsGrid.AsignarLayoutLectura = True
+            Return True
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
     Private Sub Cargar_GClientesTactil()
 
         Dim i, j As Integer
@@ -571,7 +588,7 @@ Partial Public Class ClientControlForm
             .ValueLists("Lista2").ValueListItems.Add(0, " ")
 
             For Each tp In ControlFiscal.Paises.ListaPaisesOrdenadaPorNombre
-                .ValueLists("Lista2").ValueListItems.Add(tp.CodigoPais, tp.NombrePais)
+                .ValueLists("Lista2").ValueListItems.Add(tp.Item1, tp.Item2)
             Next
 
             .ValueLists("Lista2").DisplayStyle = Infragistics.Win.ValueListDisplayStyle.DisplayText

@@ -30,6 +30,12 @@ Partial Public Class CustomerMaintenance
 
     Public Event BeforeChange(ByRef allowChange As Boolean)
 
+    ' Set by the customer screen: start a new record when it is shown, allow new records, and
+    ' give a new record the next free code.
+    Public AutoNuevoenVisto As Boolean
+    Public PermitirAltas As Boolean
+    Public Autonumerico As Boolean
+
     ''' <summary>
     ''' Line tables: 1 employees, 2 agreed article prices, 3 branches, 4 contact people. Each flag
     ''' links its table; the last one starts in simplified entry.

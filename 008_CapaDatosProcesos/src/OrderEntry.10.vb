@@ -255,7 +255,7 @@ Partial Public Class OrderEntry
                             Return
                         End If
                         If Not okh(document, creditSeries) Then
-                            MessageBoxError(String.Format(Traducs.Traducs.Traduc(9384), _configuration.TerminalDescription), False, False)
+                            MessageBoxError(String.Format(Traducs.Traducs.Traduc(9384), _configuration.NombreTerminal), False, False)
                             Return
                         End If
                         Dim authorization As String = ""

@@ -103,7 +103,7 @@ Partial Public Class OrderEntry
 
             ' A default delivery person of 0 still fails the check that follows.
             If purd.Cabecera.Repartidor = 0 Then
-                purd.Cabecera.Repartidor = _configuration.Parametros.Repartidor_PorDefecto
+                purd.Cabecera.Repartidor = _configuration.TerminalSettings.Repartidor_PorDefecto
             End If
             If purd.Cabecera.Repartidor = 0 Then
                 MessageBoxError(Traducs.Traducs.Traduc(4397), False, False)
@@ -303,17 +303,17 @@ Partial Public Class OrderEntry
             ' Counter sales to exempt customers take IsSent from ConCliente_FS. IsLocked and
             ' IsVoided choose between delivery note and invoice further down.
             If _orderType = ModTiposTpv.TiposComanda.Mostrador AndAlso pMensajesAuxiliaresCruzado.IsExempt Then
-                .IsSent = _configuration.Parametros.ConCliente_FS
+                .IsSent = _configuration.TerminalSettings.ConCliente_FS
             End If
 
             If Not AppConfiguration.MotorPOSMenu_Activo() Then
                 .IsLocked = (_orderType = ModTiposTpv.TiposComanda.Mostrador AndAlso
                      pMensajesAuxiliaresCruzado.IsGift AndAlso
-                     _configuration.Parametros.ConCliente_AL AndAlso ConfigContext.TienePermisoAuxiliarActivo)
+                     _configuration.TerminalSettings.ConCliente_AL AndAlso ConfigContext.TienePermisoAuxiliarActivo)
 
                 .IsVoided = (_orderType = ModTiposTpv.TiposComanda.Mostrador AndAlso
                      pMensajesAuxiliaresCruzado.IsGift AndAlso
-                     _configuration.Parametros.ConCliente_FA AndAlso
+                     _configuration.TerminalSettings.ConCliente_FA AndAlso
                      ConfigContext.TienePermisoAuxiliarActivo AndAlso
                      ConfigContext.TienePermisoFacturasGrupo)
             Else
@@ -326,8 +326,8 @@ Partial Public Class OrderEntry
             .IsFiscal = False
             ' Email is requested only when the option is visible, an email configuration code
             ' above 0 exists and the customer IsPrinted.
-            .SendEmail = _configuration.Parametros.VisualizarOpcion_EnviosEmail AndAlso
-                _configuration.Parametros.Codigo_Config_Email > 0 AndAlso
+            .SendEmail = _configuration.TerminalSettings.VisualizarOpcion_EnviosEmail AndAlso
+                _configuration.TerminalSettings.Codigo_Config_Email > 0 AndAlso
                 pMensajesAuxiliaresCruzado.IsPrinted
             .TipAmount = pImporteEntregado
         End With
@@ -395,7 +395,7 @@ Partial Public Class OrderEntry
         Dim pImporteAux1 As Decimal = 0
         Dim pImporteAux2 As Decimal = 0
         Dim pImporteAux3 As Decimal = 0
-        Dim pAbrirCajon As Boolean = _configuration.Parametros.AbrirCajonDespuesDeCerrar
+        Dim pAbrirCajon As Boolean = _configuration.TerminalSettings.AbrirCajonDespuesDeCerrar
         Dim pPagoDirecto As Boolean = False
         Dim pFormaPago As DsParametrosTpv.FormasDePagoRow = _configuration.FormaPagoPorDefecto
         Dim pTipoImpresion As ModTiposTpv.TiposImpresionDocumentos = ModTiposTpv.TiposImpresionDocumentos.Ninguno
@@ -432,7 +432,7 @@ Partial Public Class OrderEntry
             pFormaPago = _configuration.FormaPagoEfectivo
             pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Ticket
         ElseIf purd.Cabecera.Personal Then
-            If _configuration.Parametros.DesactivarPagoDirectoConsumoPersonal Then
+            If _configuration.TerminalSettings.DesactivarPagoDirectoConsumoPersonal Then
                 pPagoDirecto = False
             Else
                 pPagoDirecto = True
@@ -886,9 +886,9 @@ Partial Public Class OrderEntry
                     DeshacerTotalizacion(purd)
                     Return False
                 End If
-                Dim pAlmacen As Decimal = _configuration.Parametros.Almacen_Salida
+                Dim pAlmacen As Decimal = _configuration.TerminalSettings.Almacen_Salida
                 If purd.Cabecera.Weblink >= 2 Then
-                    pAlmacen = _configuration.Parametros.Almacen_Salida_Comandas_Externas
+                    pAlmacen = _configuration.TerminalSettings.Almacen_Salida_Comandas_Externas
                 End If
                 ' ComprobarSiTodoBien is checked both before and after Procesar; either failure
                 ' shows the maintenance report and aborts.
@@ -961,8 +961,8 @@ Partial Public Class OrderEntry
             End Select
         End If
 
-        If _configuration.Parametros.Pedir_Cod_Informativo Then
-            If _configuration.Parametros.Asignar_CPCli_A_CodInformativo AndAlso purd.Cabecera.CodigoInformativo = "" Then
+        If _configuration.TerminalSettings.Pedir_Cod_Informativo Then
+            If _configuration.TerminalSettings.Asignar_CPCli_A_CodInformativo AndAlso purd.Cabecera.CodigoInformativo = "" Then
                 purd.Cabecera.CodigoInformativo = pMensajesAuxiliaresCruzado.CustomerCity
             End If
             Dim pPedirCodigo As InformativeCodeHandler = _messageRequested
@@ -1128,7 +1128,7 @@ Partial Public Class OrderEntry
             ' Loyalty is skipped for delivery notes and native documents. An external provider
             ' needs a client id.
             If eTipoDocumento <> ModTiposTpv.TiposDocumento.AlbaranClientes AndAlso Not esDocumentoGestion Then
-                If _configuration.LoyaltyActivo Then
+                If _configuration.HasLoyalty Then
                     If Loyalty.ProviderKind = LoyaltyProviderBase.ProviderMode.Externo Then
                         If Loyalty.Settings IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(pDoc.Item2.Cabecera.LoyaltyClientId) Then
                             Task.WhenAll(New Task(Of (Boolean, String))() {
@@ -1277,7 +1277,7 @@ Partial Public Class OrderEntry
         ' at the end then prints all documents.
         Dim pImprimir As Boolean = DebeImprimir(esDocumentoGestion, pPagoDirecto, eTipoDocumento, pVariablesAuxiliaresCalendar.PrintFormat,
                                                 pCabeceraFactura.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Factura)
-        If pVarios AndAlso Not _configuration.Parametros.Imprimir_Ticket Then
+        If pVarios AndAlso Not _configuration.TerminalSettings.Imprimir_Ticket Then
             pImprimir = False
         End If
 
@@ -1477,7 +1477,7 @@ Partial Public Class OrderEntry
                         MessageBoxError(Traducs.Traducs.Traduc(9886), False, False)
                     Else
                         Dim pMensajeEntrada As String = ""
-                        If Not SerialNumberRegistry.Registrar(_sessionDate, pArticulo, pLinea, _configuration.Parametros,
+                        If Not SerialNumberRegistry.Registrar(_sessionDate, pArticulo, pLinea, _configuration.TerminalSettings,
                                                               _configuration.ObtenerRelacionPublica(pLinea.RelacionesPublicas),
                                                               pConsumiciones, pMensajeEntrada) Then
                             MessageBoxError(pMensajeEntrada, False, False)
@@ -1493,7 +1493,7 @@ Partial Public Class OrderEntry
 
             CloakroomSettings.ActualizarPerchas(CType(pDocVenta.Item1.Lin(1), DsComandas.Comandas_LineasDataTable), pDocVenta.Item2.Cabecera)
             Dim pPerchas As DsGuardarropaTPV.PerchasImpresionDataTable = CloakroomSettings.ActualizarPerchas(pDocVenta.Item2.Cabecera,
-                                                                                                               _configuration.Parametros.Numero_Identificacion_Local)
+                                                                                                               _configuration.TerminalSettings.Numero_Identificacion_Local)
             ImprimirPerchas(pPerchas)
             GuardarHistorico(pDocVenta.Item2)
             If Not esDocumentoGestion Then
@@ -1606,7 +1606,7 @@ Partial Public Class OrderEntry
                                                                        CType(pDocVenta.Item2.Cabecera.Tipo, ModTiposTpv.TiposDocumento))
         Next
 
-        If _configuration.Parametros.Imprimir_Ticket Then
+        If _configuration.TerminalSettings.Imprimir_Ticket Then
             ImprimirTickets(pDocumentos.Values.ToList())
         End If
         If Notifier IsNot Nothing Then

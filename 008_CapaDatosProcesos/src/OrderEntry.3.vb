@@ -205,7 +205,7 @@ Partial Public Class OrderEntry
         End If
 
         If Not ValidateCreditSeries(documento, serieFinal) Then
-            MessageBoxError(String.Format(Traduc(9384), _configuration.TerminalDescription), False, False)
+            MessageBoxError(String.Format(Traduc(9384), _configuration.NombreTerminal), False, False)
             Return False
         End If
 

@@ -235,4 +235,217 @@ Partial Public Class PosTerminalConfig
     Dim _secondDocumentIndex As Int32
     Dim _reportText As String
     Dim _visaPayLinkLines As Global.CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow
+
+    ''' <summary>
+    ''' Configuration of the point of sale Terminal on Fecha. With Cargar the terminal, its
+    ''' payment methods and its price settings are read at once; HasPendingSync then tells
+    ''' whether that failed and TerminalName holds the reason.
+    ''' </summary>
+    Public Sub New(ByVal Terminal As Int32, ByVal Fecha As DateTime, ByVal TerminalId As Int32, ByVal Cargar As Boolean)
+        _syncLock = New Object
+        _terminalCode = Terminal
+        _loadDate = Fecha
+        _optionCache = New Dictionary(Of String, Boolean)
+        _posParameters = New Global.CapaDatos.DsParametrosTpv
+        _terminals = New DsTerminales
+        _jalterixData = New DsJalterix
+        _loyaltyData = New DsConfigFidelizacion
+        _terminalName = ""
+        _reportText = ""
+        _discountTermsText = ""
+        If Cargar Then Leer()
+    End Sub
+
+    ''' <summary>
+    ''' Reads the terminal's settings, its payment methods 1 to 9, its price type for the day's
+    ''' shift and the loyalty and Jalterix settings.
+    ''' </summary>
+    Public Sub Leer()
+        SyncLock _syncLock
+            _isLoading = True
+            _hasPendingSync = False
+            _terminalName = ""
+            Try
+                Dim Parametros As New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", _terminalCode)}
+                Using ta As New CapaUtil.zTableAdapter
+                    ta.FillConParametros(_posParameters.ParametrosDelTerminal, TerminalSelectFields, TerminalFromClause, "Terminales.Codigo = @Codigo", Parametros, "", True)
+                    If _posParameters.ParametrosDelTerminal.Rows.Count = 0 Then
+                        _hasPendingSync = True
+                        _terminalName = String.Format("Falta configurar el terminal {0}.", _terminalCode)
+                        Return
+                    End If
+                    _terminalSettings = _posParameters.ParametrosDelTerminal(0)
+                    _localCode = CDec(If(IsDBNull(_terminalSettings("Codigo_Local")), 0D, _terminalSettings("Codigo_Local")))
+
+                    ta.Fill(_posParameters.FormasDePago, PaymentMethodSelectFields, PaymentMethodFromClause, "", "FormasDePago.Codigo", True)
+                    _paymentMethod1 = FormaPagoDelTerminal(1)
+                    _paymentMethod2 = FormaPagoDelTerminal(2)
+                    _paymentMethod3 = FormaPagoDelTerminal(3)
+                    _paymentMethod4 = FormaPagoDelTerminal(4)
+                    _paymentMethod5 = FormaPagoDelTerminal(5)
+                    _paymentMethod6 = FormaPagoDelTerminal(6)
+                    _paymentMethod7 = FormaPagoDelTerminal(7)
+                    _paymentMethod8 = FormaPagoDelTerminal(8)
+                    _paymentMethod9 = FormaPagoDelTerminal(9)
+
+                    ta.FillConParametros(_terminals.TerminalesTipoPrecio, "*", "TerminalesTipoPrecio", "Codigo = @Codigo", Parametros, "Linea", True)
+                    ta.FillConParametros(_terminals.Terminales_HoraFeliz, "*", "Terminales_HoraFeliz", "Codigo = @Codigo", Parametros, "Linea", True)
+                    _terminalPriceType = If(_terminals.TerminalesTipoPrecio.Count > 0, _terminals.TerminalesTipoPrecio(0), Nothing)
+                    _happyHourRow = If(_terminals.Terminales_HoraFeliz.Count > 0, _terminals.Terminales_HoraFeliz(0), Nothing)
+
+                    ta.Fill(_jalterixData.Config_Jalterix, "*", "Config_Jalterix", "", "Codigo", True)
+                    _jalterixConfig = If(_jalterixData.Config_Jalterix.Count > 0, _jalterixData.Config_Jalterix(0), Nothing)
+                    _hasJalterix = _jalterixConfig IsNot Nothing AndAlso Not _jalterixConfig.IsNull("ActivarJalterix") AndAlso _jalterixConfig.ActivarJalterix
+
+                    ta.Fill(_loyaltyData.Config_Fidelizacion, "*", "Config_Fidelizacion", "", "Codigo", True)
+                    _loyaltyConfig = If(_loyaltyData.Config_Fidelizacion.Count > 0, _loyaltyData.Config_Fidelizacion(0), Nothing)
+                    _hasLoyalty = _loyaltyConfig IsNot Nothing
+                    If _hasLoyalty Then
+                        _loyaltyMinimum = CDec(If(IsDBNull(_loyaltyConfig("Puntos_Minimos")), 0D, _loyaltyConfig("Puntos_Minimos")))
+                    End If
+                End Using
+                _isLoaded = True
+            Catch ex As Exception
+                _hasPendingSync = True
+                _terminalName = ex.Message
+            Finally
+                _isLoading = False
+            End Try
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' The payment method in the terminal's slot n (Forma_Pago1 to Forma_Pago9), Nothing when the
+    ''' slot is empty or the method does not exist.
+    ''' </summary>
+    Private Function FormaPagoDelTerminal(ByVal n As Integer) As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow
+        Dim Valor As Object = _terminalSettings("Forma_Pago" & n)
+        If IsDBNull(Valor) OrElse CDec(Valor) = 0 Then Return Nothing
+        Return _posParameters.FormasDePago.FindByCodigo(CDec(Valor))
+    End Function
+
+    Public ReadOnly Property TerminalSettings As Global.CapaDatos.DsParametrosTpv.ParametrosDelTerminalRow
+        Get
+            Return _terminalSettings
+        End Get
+    End Property
+
+    Public ReadOnly Property TerminalCode As Int32
+        Get
+            Return _terminalCode
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when the configuration could not be read; TerminalName then holds the reason.
+    ''' </summary>
+    Public ReadOnly Property HasPendingSync As Boolean
+        Get
+            Return _hasPendingSync
+        End Get
+    End Property
+
+    Public ReadOnly Property TerminalName As String
+        Get
+            Return _terminalName
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The terminal's description, "" before it is read.
+    ''' </summary>
+    Public ReadOnly Property NombreTerminal As String
+        Get
+            If _terminalSettings Is Nothing OrElse _terminalSettings.IsNull("Descripcion") Then Return ""
+            Return _terminalSettings.Descripcion
+        End Get
+    End Property
+
+    Public ReadOnly Property TerminalPriceType As Global.CapaDatos.DsTerminales.TerminalesTipoPrecioRow
+        Get
+            Return _terminalPriceType
+        End Get
+    End Property
+
+    Public ReadOnly Property PaymentMethod3 As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow
+        Get
+            Return _paymentMethod3
+        End Get
+    End Property
+
+    Public ReadOnly Property PaymentMethod9 As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow
+        Get
+            Return _paymentMethod9
+        End Get
+    End Property
+
+    Public ReadOnly Property HasJalterix As Boolean
+        Get
+            Return _hasJalterix
+        End Get
+    End Property
+
+    Public ReadOnly Property JalterixConfig As Global.CapaDatos.DsJalterix.Config_JalterixRow
+        Get
+            Return _jalterixConfig
+        End Get
+    End Property
+
+    Public ReadOnly Property HasLoyalty As Boolean
+        Get
+            Return _hasLoyalty
+        End Get
+    End Property
+
+    Public ReadOnly Property PlaysMissingItemSound As Boolean
+        Get
+            Return _playsMissingItemSound
+        End Get
+    End Property
+
+    Public ReadOnly Property MissingItemSound As Global.CapaDatos.DsSonidoArticuloInexistente.Sonido_Articulo_InexistenteRow
+        Get
+            Return _missingItemSound
+        End Get
+    End Property
+
+    Public ReadOnly Property DiscountTermsText As String
+        Get
+            Return _discountTermsText
+        End Get
+    End Property
+
+    Public ReadOnly Property SecondDocumentIndex As Int32
+        Get
+            Return _secondDocumentIndex
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The series text the sale screen last chose for its report.
+    ''' </summary>
+    Public Property ReportText As String
+        Get
+            Return _reportText
+        End Get
+        Set(value As String)
+            _reportText = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Euros to one Gibraltar pound, shared by every terminal configuration.
+    ''' </summary>
+    Public Shared ReadOnly Property SharedAmount As Decimal
+        Get
+            Return _sharedAmount
+        End Get
+    End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        If _posParameters IsNot Nothing Then _posParameters.Dispose()
+        If _terminals IsNot Nothing Then _terminals.Dispose()
+        If _jalterixData IsNot Nothing Then _jalterixData.Dispose()
+        If _loyaltyData IsNot Nothing Then _loyaltyData.Dispose()
+    End Sub
 End Class
