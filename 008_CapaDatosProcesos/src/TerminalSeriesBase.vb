@@ -27,4 +27,15 @@ Public MustInherit Class TerminalSeriesBase
     Public MustOverride Function BuildSeriesCode(Valor As String) As String
     Public MustOverride Function FormatSeriesLabel(Valor As String) As String
 
+    ''' <summary>
+    ''' The series the terminal uses for a movement type, "" when it has none.
+    ''' </summary>
+    Public Function SerieDeTipo(ByVal Tipo As CapaUtil.ModTiposTpv.TipoSerieEnTerminal) As String
+        If _terminalSeriesTable Is Nothing Then Return ""
+        For Each Fila As TerminalesSeriesRow In _terminalSeriesTable.Select(String.Format("TipoMovimiento = {0}", CInt(Tipo)))
+            If Not Fila.IsNull("Serie") Then Return Fila.Serie
+        Next
+        Return ""
+    End Function
+
 End Class

@@ -23,6 +23,29 @@ Partial Public Class TerminalSeriesCatalog
 #End Region
 
 #Region "Métodos privados - accesos a Dataset y series usadas"
+    ''' <summary>
+    ''' The three default series are the bar, table and delivery-note invoice series of the first
+    ''' series handler; "" when there is none.
+    ''' </summary>
+    Private Function GetFirstDefaultSeries() As String
+        Return SerieDelPrimerTipo(ModTiposTpv.TipoSerieEnTerminal.BarraMostrador)
+    End Function
+
+    Private Function GetSecondDefaultSeries() As String
+        Return SerieDelPrimerTipo(ModTiposTpv.TipoSerieEnTerminal.Mesa)
+    End Function
+
+    Private Function GetThirdDefaultSeries() As String
+        Return SerieDelPrimerTipo(ModTiposTpv.TipoSerieEnTerminal.FacturaAlbaran)
+    End Function
+
+    Private Function SerieDelPrimerTipo(ByVal Tipo As ModTiposTpv.TipoSerieEnTerminal) As String
+        If seriesByType Is Nothing Then Return ""
+        For Each terminalSeries As TerminalSeriesBase In seriesByType.Values
+            Return terminalSeries.SerieDeTipo(Tipo)
+        Next
+        Return ""
+    End Function
     Private Sub LoadTerminalSeries(ByVal seriesTable As CapaDatos.DsSeriesTpv.SeriesTpvDataTable, ByVal departmentLines As CapaDatos.DsDepartamentosTerminales.DepartamentosTerminales_LineasDataTable)
 
         Dim seriesCodes(0), description As String
@@ -37,54 +60,54 @@ Partial Public Class TerminalSeriesCatalog
 
         For Each terminalSeries As TerminalSeriesBase In Me.seriesByType.Values
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Nota_Provee_GRE)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Nota_Provee_GRE)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Nota_Provee_FAC)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Nota_Provee_FAC)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Nota_Provee_CASHG)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Nota_Provee_CASHG)
 
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.NotaArqueo)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.NotaArqueo)
 
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Tickets)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Tickets)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Facturas)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Facturas)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Tiquets_z)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Tiquets_z)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.TiquetsRectificativos)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.TiquetsRectificativos)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Facturas_z)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Facturas_z)
 
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Comandas)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Comandas)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Labels)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Labels)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Labels_MD)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Labels_MD)
 
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Regularizaciones)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Regularizaciones)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.OMI_OP)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.OMI_OP)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.OMI_OM)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.OMI_OM)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.OMI_TA)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.OMI_TA)
 
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.OMC_OP)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.OMC_OP)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.OMC_OM)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.OMC_OM)
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.OMC_TA)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.OMC_TA)
 
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.Lolas)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.Lolas)
 
             ReDim Preserve seriesCodes(seriesCodes.Length)
-            seriesCodes(seriesCodes.Length - 1) = terminalSeries.qif(ModTiposTpv.TipoSerieEnTerminal.ProformaVenta)
+            seriesCodes(seriesCodes.Length - 1) = terminalSeries.SerieDeTipo(ModTiposTpv.TipoSerieEnTerminal.ProformaVenta)
             ' Only the first entry of seriesByType is read, because the loop exits after one pass;
             ' any other entries add no codes.
             Exit For
