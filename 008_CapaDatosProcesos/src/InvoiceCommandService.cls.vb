@@ -84,7 +84,7 @@ Partial Public Class InvoiceCommandService
         ' Every payment must be Normal or Pago_A_Cuenta. The first payment of any other type
         ' rejects the whole order.
         For Each payment As CapaDatos.DsComandas.Comandas_PagosRow In order.Lin(9).Select()
-            Select Case terminalConfig.GetSpecialPaymentType(payment.Forma_Pago, True)
+            Select Case terminalConfig.ObtenerTipoFormaPagoEspecial(payment.Forma_Pago, True)
                 Case ModTiposTpv.TiposFPEspeciales.Normal, ModTiposTpv.TiposFPEspeciales.Pago_A_Cuenta
                     Continue For
             End Select
@@ -169,7 +169,7 @@ Partial Public Class InvoiceCommandService
         ' one line with its method and amount.
         For Each payment As CapaDatos.DsComandas.Comandas_PagosRow In order.Lin(9).Select()
             header.IsSynced = True
-            header.Lines.Add(New PaymentMethodAmount With {._paymentMethod = terminalConfig.GetPaymentMethod(payment.Forma_Pago, True), ._amount = payment.Importe})
+            header.Lines.Add(New PaymentMethodAmount With {._paymentMethod = terminalConfig.ObtenerFormaPago(payment.Forma_Pago, True), ._amount = payment.Importe})
         Next
 
         ' Email needs an email configuration code above zero, plus either an explicit address or a

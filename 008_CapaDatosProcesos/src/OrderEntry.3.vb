@@ -599,7 +599,7 @@ Partial Public Class OrderEntry
         ' it is about to be saved.
         For Each pago As Documentos_PagosRow In documento.Lin(8).Select(String.Format("Estado = {0}", 0))
             Dim vale As New VoucherPayment()
-            Dim tipoEspecial As TiposFPEspeciales = _configuration.rlb(pago.Forma_Pago, True)
+            Dim tipoEspecial As TiposFPEspeciales = _configuration.ObtenerTipoFormaPagoEspecial(pago.Forma_Pago, True)
             Select Case tipoEspecial
                 Case TiposFPEspeciales.Visa
                     CardPaymentService.ajyv(pago.MetaInfo, documento.guc.Serie, documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha)

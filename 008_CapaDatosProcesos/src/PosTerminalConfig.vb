@@ -324,6 +324,46 @@ Partial Public Class PosTerminalConfig
         Return _posParameters.FormasDePago.FindByCodigo(CDec(Valor))
     End Function
 
+    ''' <summary>
+    ''' The payment method with that code, Nothing when it does not exist. With Releer the
+    ''' payment methods are read again when the code is not among those loaded.
+    ''' </summary>
+    Public Function ObtenerFormaPago(ByVal Codigo As Decimal, ByVal Releer As Boolean) As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow
+        Dim Fila As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow = _posParameters.FormasDePago.FindByCodigo(Codigo)
+        If Fila Is Nothing AndAlso Releer Then
+            Using ta As New CapaUtil.zTableAdapter
+                ta.Fill(_posParameters.FormasDePago, PaymentMethodSelectFields, PaymentMethodFromClause, "", "FormasDePago.Codigo", True)
+            End Using
+            Fila = _posParameters.FormasDePago.FindByCodigo(Codigo)
+        End If
+        Return Fila
+    End Function
+
+    Public Function ExisteFormaPago(ByVal Codigo As Decimal, ByVal Releer As Boolean) As Boolean
+        Return ObtenerFormaPago(Codigo, Releer) IsNot Nothing
+    End Function
+
+    ''' <summary>
+    ''' The special kind of a payment method, SinEspecificar when it has none or does not exist.
+    ''' </summary>
+    Public Function ObtenerTipoFormaPagoEspecial(ByVal Codigo As Decimal, ByVal Releer As Boolean) As CapaUtil.ModTiposTpv.TiposFPEspeciales
+        Dim Fila As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow = ObtenerFormaPago(Codigo, Releer)
+        If Fila Is Nothing OrElse Fila.IsNull("Tipo_FP") OrElse Fila.Tipo_FP = 0 Then Return CapaUtil.ModTiposTpv.TiposFPEspeciales.SinEspecificar
+        Return CType(Fila.Tipo_FP, CapaUtil.ModTiposTpv.TiposFPEspeciales)
+    End Function
+
+    ''' <summary>
+    ''' The terminal slot (1 to 10, Forma_Pago1 to Forma_Pago10) that holds the payment method,
+    ''' 0 when none does.
+    ''' </summary>
+    Public Function GetPaymentMethodKey(ByVal Codigo As Decimal) As Integer
+        If _terminalSettings Is Nothing Then Return 0
+        For n As Integer = 1 To 10
+            If Not IsDBNull(_terminalSettings("Forma_Pago" & n)) AndAlso CDec(_terminalSettings("Forma_Pago" & n)) = Codigo Then Return n
+        Next
+        Return 0
+    End Function
+
     Public ReadOnly Property TerminalSettings As Global.CapaDatos.DsParametrosTpv.ParametrosDelTerminalRow
         Get
             Return _terminalSettings

@@ -176,10 +176,10 @@ Partial Public Class ServicioImpresionCocina
         ' and an empty name go on the headers.
         If pComanda.HayDatos() AndAlso pComanda.Cabecera.Empleado_Ultimo > 0 Then
             empleado = pComanda.Cabecera.Empleado_Ultimo
-            nombreEmpleado = _configTerminal.ObtenerNombreEmpleado(pComanda.Cabecera.Empleado_Ultimo)
+            nombreEmpleado = EmployeeMaintenance.ObtenerNombreEmpleado(pComanda.Cabecera.Empleado_Ultimo)
         ElseIf comandaAnterior.HayDatos() AndAlso comandaAnterior.Cabecera.Empleado_Ultimo > 0 Then
             empleado = comandaAnterior.Cabecera.Empleado_Ultimo
-            nombreEmpleado = _configTerminal.ObtenerNombreEmpleado(comandaAnterior.Cabecera.Empleado_Ultimo)
+            nombreEmpleado = EmployeeMaintenance.ObtenerNombreEmpleado(comandaAnterior.Cabecera.Empleado_Ultimo)
         End If
 
 
