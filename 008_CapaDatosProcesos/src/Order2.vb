@@ -1848,7 +1848,7 @@ Partial Public Class Order2
       comanda.Cabecera.Num_Impresiones = 0
       comanda.Cabecera.QueHacerConDescuento = 0
       comanda.Cabecera.Tipo_Precio_Comanda = 0
-      comanda.Cabecera.NumeroReferenciaAnulaciones = SettingsHeaderValidator.blic()
+      comanda.Cabecera.NumeroReferenciaAnulaciones = SettingsHeaderValidator.SiguienteReferenciaAnulaciones()
       comanda.Cabecera.Tipo_Comanda_Weblink = 0
       comanda.Cabecera.IdWeblink = documento.Cabecera.IdWeblink
       comanda.Cabecera.IdMarketplace = documento.Cabecera.IdMarketplace
@@ -2533,7 +2533,7 @@ Partial Public Class Order2
       comanda.Cabecera.Total_Con_Propina = signo * documento.Cabecera.Total_Con_Propina
       comanda.Cabecera.IVA_Incluido = documento.Cabecera.IVA_Incluido
 
-      comanda.Cabecera.Num_Comanda_Cocina = SettingsHeaderValidator.blib()
+      comanda.Cabecera.Num_Comanda_Cocina = SettingsHeaderValidator.SiguienteNumeroCocina()
       comanda.Cabecera.Puntos_Obtenidos = 0
       comanda.Cabecera.Puntos_Regalo = 0
       comanda.Cabecera.Total_Bultos = signo * documento.Cabecera.Numero_Articulos
@@ -2559,7 +2559,7 @@ Partial Public Class Order2
       comanda.Cabecera.Weblink = 0
       comanda.Cabecera.QueHacerConDescuento = 0
       comanda.Cabecera.Tipo_Precio_Comanda = 0
-      comanda.Cabecera.NumeroReferenciaAnulaciones = SettingsHeaderValidator.blic()
+      comanda.Cabecera.NumeroReferenciaAnulaciones = SettingsHeaderValidator.SiguienteReferenciaAnulaciones()
       comanda.Cabecera.Tipo_Comanda_Weblink = Cabecera.Tipo
       comanda.Cabecera.IdWeblink = 0
       comanda.Cabecera.IdMarketplace = ""

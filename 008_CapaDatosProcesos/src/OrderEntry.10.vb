@@ -255,7 +255,7 @@ Partial Public Class OrderEntry
                             Return
                         End If
                         If Not okh(document, creditSeries) Then
-                            MessageBoxError(String.Format(Traducs.Traducs.Traduc(9384), _configuration.TerminalDescription), False, False)
+                            MessageBoxError(String.Format(Traducs.Traducs.Traduc(9384), _configuration.NombreTerminal), False, False)
                             Return
                         End If
                         Dim authorization As String = ""
@@ -407,15 +407,15 @@ Partial Public Class OrderEntry
                                             creditNote.Cabecera.Puntos_Acumulados = ClientEditor.agol(client.agok.Codigo, String.Empty)
                                         End If
                                     Else
-                                        Dim customer As CustomerMaintenance = CustomerMaintenance.agla(creditNote.Cabecera.Codigo_Cliente)
+                                        Dim customer As CustomerMaintenance = CustomerMaintenance.LeerCliente(creditNote.Cabecera.Codigo_Cliente)
                                         If customer IsNot Nothing AndAlso customer.HayDatos() Then
                                             If creditNote.Cabecera.Total_Puntos <> 0D OrElse creditNote.Cabecera.Total_Puntos_Regalo <> 0D Then
                                                 Dim customerPointsError As String = ""
-                                                If Not CustomerMaintenance.agju(customer.aghr.Codigo, creditNote.Cabecera.Total_Puntos - creditNote.Cabecera.Total_Puntos_Regalo, _sessionDate, creditNote.Cabecera.Terminal, customerPointsError) Then
+                                                If Not CustomerMaintenance.AnotarPuntos(customer.CustomerRow.Codigo, creditNote.Cabecera.Total_Puntos - creditNote.Cabecera.Total_Puntos_Regalo, _sessionDate, creditNote.Cabecera.Terminal, customerPointsError) Then
                                                     MessageBoxError(Traducs.Traducs.Traduc(9391) & vbCrLf & customerPointsError, False, False)
                                                 End If
                                             End If
-                                            creditNote.Cabecera.Puntos_Acumulados = CustomerMaintenance.agjs(customer.aghr.Codigo, String.Empty)
+                                            creditNote.Cabecera.Puntos_Acumulados = CustomerMaintenance.PuntosAcumulados(customer.CustomerRow.Codigo, String.Empty)
                                         End If
                                     End If
                                 End If

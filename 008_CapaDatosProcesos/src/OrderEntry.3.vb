@@ -205,7 +205,7 @@ Partial Public Class OrderEntry
         End If
 
         If Not ValidateCreditSeries(documento, serieFinal) Then
-            MessageBoxError(String.Format(Traduc(9384), _configuration.TerminalDescription), False, False)
+            MessageBoxError(String.Format(Traduc(9384), _configuration.NombreTerminal), False, False)
             Return False
         End If
 
@@ -296,15 +296,15 @@ Partial Public Class OrderEntry
                         abono.Cabecera.Puntos_Acumulados = ClientEditor.agol(Cliente.agok.Codigo, String.Empty)
                     End If
                 Else
-                    Dim Cliente As CustomerMaintenance = CustomerMaintenance.agla(abono.Cabecera.Codigo_Cliente)
+                    Dim Cliente As CustomerMaintenance = CustomerMaintenance.LeerCliente(abono.Cabecera.Codigo_Cliente)
                     If Cliente IsNot Nothing AndAlso Cliente.HayDatos() Then
                         If abono.Cabecera.Total_Puntos <> 0 OrElse abono.Cabecera.Total_Puntos_Regalo <> 0 Then
                             Dim errPuntos As String = ""
-                            If Not CustomerMaintenance.agju(Cliente.aghr.Codigo, abono.Cabecera.Total_Puntos - abono.Cabecera.Total_Puntos_Regalo, _sessionDate, abono.Cabecera.Terminal, errPuntos) Then
+                            If Not CustomerMaintenance.AnotarPuntos(Cliente.CustomerRow.Codigo, abono.Cabecera.Total_Puntos - abono.Cabecera.Total_Puntos_Regalo, _sessionDate, abono.Cabecera.Terminal, errPuntos) Then
                                 MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
                             End If
                         End If
-                        abono.Cabecera.Puntos_Acumulados = CustomerMaintenance.agjs(Cliente.aghr.Codigo, String.Empty)
+                        abono.Cabecera.Puntos_Acumulados = CustomerMaintenance.PuntosAcumulados(Cliente.CustomerRow.Codigo, String.Empty)
                     End If
                 End If
             End If
@@ -599,7 +599,7 @@ Partial Public Class OrderEntry
         ' it is about to be saved.
         For Each pago As Documentos_PagosRow In documento.Lin(8).Select(String.Format("Estado = {0}", 0))
             Dim vale As New VoucherPayment()
-            Dim tipoEspecial As TiposFPEspeciales = _configuration.rlb(pago.Forma_Pago, True)
+            Dim tipoEspecial As TiposFPEspeciales = _configuration.ObtenerTipoFormaPagoEspecial(pago.Forma_Pago, True)
             Select Case tipoEspecial
                 Case TiposFPEspeciales.Visa
                     CardPaymentService.ajyv(pago.MetaInfo, documento.Cabecera.Serie, documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha)

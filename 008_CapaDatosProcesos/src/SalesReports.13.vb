@@ -288,12 +288,12 @@ Partial Public Class SalesReports
 
             Ta.FillMasivo(Tabla, cCampos, cEstructura, cFiltro, "Fecha", False, True, cGroup)
 
-            Dim TblALMACEN As DataTable = TerminalMaintenanceValidator.akeu()
+            Dim TblALMACEN As DataTable = TerminalMaintenanceValidator.TablaTerminales()
 
             Dim RwALMACEN As DataRow
 
             Dim tblSalon As New DataTable
-            tblSalon = SalonLookup.bljw()
+            tblSalon = SalonLookup.TablaSalones()
             Dim RwSalon As DataRow
 
 

@@ -131,7 +131,7 @@ Partial Public Class SalesReports3
                 Impresion.EscribirTexto(DescripcionTerminal)
                 If MostrarHoraListado Then Impresion.EscribirTexto(String.Concat(Traduc(5896), Date.Now.ToLongTimeString))
                 If HayQueNumerarTerminales = True Then
-                    NumCorTerminal = TerminalMaintenanceValidator.NumeroCorrelativoTerminal(CDec(Parametro("TerminalInicial")))
+                    NumCorTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))
                 End If
                 If HayQueNumerarTurnos = True Then
@@ -178,7 +178,7 @@ Partial Public Class SalesReports3
                                     ' WaiterPermissions.ObtenerEmpleadoActual is printed instead.
                                     If rGen.Numerico3 = 0 Then
                                         Dim EmpNumerico As Decimal = WaiterPermissions.ObtenerEmpleadoActual()
-                                        Dim DescripcionEmpleado As String = EmployeeMaintenance.CompanyNameResolver(EmpNumerico)
+                                        Dim DescripcionEmpleado As String = EmployeeMaintenance.ObtenerNombreEmpleado(EmpNumerico)
                                         Impresion.EscribirTexto("   Emp.Cierre " & EmpNumerico & " " & DescripcionEmpleado)
                                     Else
                                         Impresion.EscribirTexto("   Emp.Cierre " & rGen.Numerico3 & " " & rGen.Cadena7)
@@ -216,7 +216,7 @@ Partial Public Class SalesReports3
                                 For Each rGen In dRowsTemp
                                     If rGen.Numerico3 = 0 Then
                                         Dim EmpNumerico As Decimal = WaiterPermissions.ObtenerEmpleadoActual()
-                                        Dim DescripcionEmpleado As String = EmployeeMaintenance.CompanyNameResolver(EmpNumerico)
+                                        Dim DescripcionEmpleado As String = EmployeeMaintenance.ObtenerNombreEmpleado(EmpNumerico)
                                         Impresion.EscribirTexto("   Emp.Cierre " & EmpNumerico & " " & DescripcionEmpleado)
                                     Else
                                         Impresion.EscribirTexto("   Emp.Cierre " & rGen.Numerico3 & " " & rGen.Cadena7)
@@ -301,7 +301,7 @@ Partial Public Class SalesReports3
                     For Each rGen In dRowsTemp
                         If rGen.Numerico3 = 0 Then
                             Dim EmpNumerico As Decimal = WaiterPermissions.ObtenerEmpleadoActual()
-                            Dim DescripcionEmpleado As String = EmployeeMaintenance.CompanyNameResolver(EmpNumerico)
+                            Dim DescripcionEmpleado As String = EmployeeMaintenance.ObtenerNombreEmpleado(EmpNumerico)
                             Impresion.EscribirTexto("   Emp.Cierre " & EmpNumerico & " " & DescripcionEmpleado)
                         Else
                             Impresion.EscribirTexto("   Emp.Cierre " & rGen.Numerico3 & " " & rGen.Cadena7)
