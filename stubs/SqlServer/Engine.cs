@@ -216,6 +216,7 @@ namespace SqlServerStandIn
         void RunSql(TokenWriter w, List<Tok> toks)
         {
             string h = toks[0].U;
+            if (h == "BACKUP") { Backup(toks); w.Done(DoneToken, TokenWriter.DoneMore | InXact, 0, 0); return; }
             _tr.TranCount = _tranCount;
             List<string> sqls;
             bool ddl = false;
@@ -258,6 +259,31 @@ namespace SqlServerStandIn
                     w.Done(DoneToken, TokenWriter.DoneMore | InXact | (_noCount || ddl || curCmd == 0xC6 ? 0 : TokenWriter.DoneCount), curCmd, changes);
             }
             if (ddl) _db.RefreshSchema();
+        }
+
+        /// <summary>BACKUP DATABASE name TO DISK = 'file': a copy of that database's SQLite file, written
+        /// at the file (an existing file is replaced; the real server would add a backup set to it).</summary>
+        void Backup(List<Tok> t)
+        {
+            if (t.Count < 6 || !t[1].Is("DATABASE") || !t[3].Is("TO") || !t[4].Is("DISK"))
+                throw new SqlError(102, 15, "Incorrect syntax near 'BACKUP'.");
+            var db = _db.Options.Find(t[2].T);
+            if (db == null) throw new SqlError(911, 16, "Database '" + t[2].T + "' does not exist. Make sure that the name is entered correctly.");
+            string file = t.FirstOrDefault(x => x.K == TK.Str)?.T ?? "";
+            string dir = System.IO.Path.GetDirectoryName(System.IO.Path.GetFullPath(file == "" ? "." : file));
+            if (file == "" || !System.IO.Directory.Exists(dir))
+                throw new SqlError(3201, 16, "Cannot open backup device '" + file + "'. Operating system error 3(The system cannot find the path specified.).");
+            if (System.IO.File.Exists(file)) System.IO.File.Delete(file);
+            using (var c = new SqliteConnection(db.ConnectionString))
+            {
+                c.Open();
+                using (var cmd = c.CreateCommand())
+                {
+                    cmd.CommandText = "VACUUM INTO $file";
+                    cmd.Parameters.AddWithValue("$file", file);
+                    cmd.ExecuteNonQuery();
+                }
+            }
         }
 
         /// <summary>SELECT @a = x, @b = y …: the select list names variables.</summary>
