@@ -4585,6 +4585,13 @@ CREATE TABLE [dbo].[GrupoComentarios] (
 )
 GO
 
+CREATE TABLE [dbo].[Grupos_De_Terminales_Cabecera] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Grupos_De_Terminales_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Grupos_De_Terminales_Lineas] (
     [Codigo] decimal(3, 0) NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,

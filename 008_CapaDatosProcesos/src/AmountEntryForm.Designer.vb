@@ -37,8 +37,7 @@ Partial Class AmountEntryForm
         Me.FirstButton.Size = New System.Drawing.Size(213, 29)
         Me.FirstButton.TabIndex = 5
         Me.FirstButton.Text = "EN EFECTIVO"
-        Me.FirstButton.UseVisualStyleBackColor = False
-        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResult
+        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SecondButton
         '
@@ -48,8 +47,7 @@ Partial Class AmountEntryForm
         Me.SecondButton.Size = New System.Drawing.Size(213, 29)
         Me.SecondButton.TabIndex = 6
         Me.SecondButton.Text = "CON TARJETA"
-        Me.SecondButton.UseVisualStyleBackColor = False
-        Me.SecondButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResult
+        Me.SecondButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AmountEntryForm
         '

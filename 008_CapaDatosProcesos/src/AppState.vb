@@ -26,4 +26,23 @@ Public Class AppState
 
 #End Region
 
+    ''' <summary>
+    ''' The general parameters (ParamGenerales, Codigo 1), read from the database on first use.
+    ''' </summary>
+    Public Shared ReadOnly Property GeneralParams As CapaDatos.DsParamGenerales.ParamGeneralesRow
+        Get
+            If generalParamsRow Is Nothing Then
+                generalParamsRow = New CapaDatos.DsParamGeneralesTableAdapters.ParamGeneralesTableAdapter().GetData().FindByCodigo(1D)
+            End If
+            Return generalParamsRow
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when the process runs with administrator rights.
+    ''' </summary>
+    Public Shared Function IsAdmin() As Boolean
+        Return New Security.Principal.WindowsPrincipal(Security.Principal.WindowsIdentity.GetCurrent()).IsInRole(Security.Principal.WindowsBuiltInRole.Administrator)
+    End Function
+
 End Class

@@ -473,7 +473,7 @@ Partial Public Class ArticleColumnValidator
         ' Association type 2 needs a department whose GetName result is not empty. The next check
         ' needs the same of a MaxiPantallas entry for type 3. Other association types skip both
         ' checks.
-        If bAux AndAlso ArticleRow.Tipo_Asociacion_Combinado = 2 AndAlso DepartmentLookup.GetName(ArticleRow.Depto_Asoc_Combinado, True) = "" Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Asociacion_Combinado = 2 AndAlso DepartmentLookup.ObtenerDescripcion(ArticleRow.Depto_Asoc_Combinado, True) = "" Then ActivaError("")
 
         bAux = PuedoValidar(row, columna, Traduc(5810), "Tipo_Asociacion_Combinado", "Maxipantalla_Asoc_Combinado")
         If bAux AndAlso ArticleRow.Tipo_Asociacion_Combinado = 3 AndAlso MaxiPantallas.GetName(ArticleRow.Maxipantalla_Asoc_Combinado, True) = "" Then ActivaError("")

@@ -386,21 +386,21 @@ Partial Public Class ArticleImporter
 
 			' cParamDatosInformes is shared by every row, so these calls run once per general
 			' parameter row on the same object.
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Tickets_Barra, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Tickets_Mesas, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Facturas_Albaranes, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Resumen_Total, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Traspaso_Hotel, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Mesas, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Facturas_Pendientes, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Invitaciones, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Propinas, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Invitaciones_Mesas, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.Menus, False)
-			cParamDatosInformes.NuevoDatosInformes(SyncOptionsB.SyncOptionsBKind.FastFood, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Tickets_Barra, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Tickets_Mesas, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Facturas_Albaranes, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Resumen_Total, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Traspaso_Hotel, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Mesas, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Facturas_Pendientes, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Invitaciones, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Propinas, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Invitaciones_Mesas, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Menus, False)
+			cParamDatosInformes.SetOption(SyncOptionsB.SyncOptionsBKind.FastFood, False)
 
-			cParamG.pTPV_Normal.NuevaNumeracionInformes = cParamDatosInformes.NumeracionInformes
-			cParamG.pTPV_Normal.NuevaConfigInformes = cParamConfigInformes.ConfigInformes
+			cParamG.pTPV_Normal.NuevaNumeracionInformes = cParamDatosInformes.Label
+			cParamG.pTPV_Normal.NuevaConfigInformes = cParamConfigInformes.Label
 
 			cParamG.pTPV_Normal.ImporteMaximoFacturarComanda = 0
 

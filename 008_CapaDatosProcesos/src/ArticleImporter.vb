@@ -267,15 +267,15 @@ Partial Public Class ArticleImporter
                     NuevoCamarero.dr.TotalHorasParciales = 0
 
                     '
-                    Permisos.EstablecerValor(CType(1, SyncOptionsCKind), False)
-                    Permisos.EstablecerValor(CType(2, SyncOptionsCKind), False)
-                    Permisos.EstablecerValor(CType(3, SyncOptionsCKind), False)
-                    Permisos.EstablecerValor(CType(4, SyncOptionsCKind), False)
-                    Permisos.EstablecerValor(CType(5, SyncOptionsCKind), False)
-                    Permisos.EstablecerValor(CType(6, SyncOptionsCKind), False)
-                    Permisos.EstablecerValor(CType(7, SyncOptionsCKind), False)
-                    Permisos.EstablecerValor(CType(8, SyncOptionsCKind), False)
-                    Permisos.EstablecerValor(CType(9, SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(1, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(2, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(3, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(4, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(5, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(6, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(7, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(8, SyncOptionsC.SyncOptionsCKind), False)
+                    Permisos.SetOption(CType(9, SyncOptionsC.SyncOptionsCKind), False)
                     ' The label is read only after all nine kinds are set, so it holds this
                     ' employee's values.
                     NuevoCamarero.dr.NuevosPermisos = Permisos.Label

@@ -97,7 +97,7 @@ Partial Public Class ArticleImporter2
                 ' A file that cannot be read ends the import whether or not Rapport is set; the
                 ' log entry is the only trace of the failure.
                 If Rapport Then
-                    EventLogger.AddEntry(String.Format(Traduc(21790), FicheroCalles))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(21790), FicheroCalles))
                     Exit Sub
                 End If
                 Exit Sub
@@ -137,42 +137,42 @@ Partial Public Class ArticleImporter2
                     ' rejects the line, and fields after the ninth are ignored. Only the first
                     ' failing check is logged for each line.
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21791), n + 1, Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21791), n + 1, Lineas(n)))
                     End If
                 ElseIf Campos(0).Length < 1 OrElse Campos(0).Length > 6 Then
                     ' The street code must be 1 to 6 characters, purely numeric, and between 1 and
                     ' 999999. The same numeric message is reused for the zone code below.
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21792), (n + 1), Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21792), (n + 1), Lineas(n)))
                     End If
                 ElseIf zRutinas.IsNumericoPuro(Campos(0)) = False Then
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21793), n + 1, Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21793), n + 1, Lineas(n)))
                     End If
                 ElseIf zDecimales.TryParseRenverel(Campos(0), Codigo_Calle) = False Then
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21794), n + 1, Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21794), n + 1, Lineas(n)))
                     End If
                 ElseIf Codigo_Calle < 1 Or Codigo_Calle > 999999 Then
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21795), n + 1, Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21795), n + 1, Lineas(n)))
                     End If
                 ElseIf Campos(1).Length < 1 OrElse Campos(1).Length > 3 Then
                     ' The zone code must be 1 to 3 characters, numeric, and between 1 and 999.
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21796), n + 1, Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21796), n + 1, Lineas(n)))
                     End If
                 ElseIf zRutinas.IsNumericoPuro(Campos(1)) = False Then
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21793), n + 1, Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21793), n + 1, Lineas(n)))
                     End If
                 ElseIf zDecimales.TryParseRenverel(Campos(1), Codigo_Alta_Comanda) = False Then
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21797), n + 1, Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21797), n + 1, Lineas(n)))
                     End If
                 ElseIf Codigo_Alta_Comanda < 1 Or Codigo_Alta_Comanda > 999 Then
                     If Rapport Then
-                        EventLogger.AddEntry(String.Format(Traduc(21798), n + 1, Lineas(n)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21798), n + 1, Lineas(n)))
                     End If
                 Else
 
@@ -182,21 +182,21 @@ Partial Public Class ArticleImporter2
                     If Campos(2).Length > 40 Then
                         Campos(2) = Campos(2).Substring(0, 40)
                         If Rapport Then
-                            EventLogger.AddEntry(String.Format(Traduc(21799), n + 1, Lineas(n)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21799), n + 1, Lineas(n)))
                         End If
                     End If
 
                     If Campos(3).Length > 5 Then
                         Campos(3) = Campos(3).Substring(0, 5)
                         If Rapport Then
-                            EventLogger.AddEntry(String.Format(Traduc(21800), n + 1, Lineas(n)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21800), n + 1, Lineas(n)))
                         End If
                     End If
 
                     If Campos(4).Length > 5 Then
                         Campos(4) = Campos(4).Substring(0, 5)
                         If Rapport Then
-                            EventLogger.AddEntry(String.Format(Traduc(21801), n + 1, Lineas(n)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21801), n + 1, Lineas(n)))
                         End If
                     End If
 
@@ -204,26 +204,26 @@ Partial Public Class ArticleImporter2
                     If Campos(5).Length > 5 Then
                         Campos(5) = Campos(5).Substring(0, 5)
                         If Rapport Then
-                            EventLogger.AddEntry(String.Format(Traduc(21802), n + 1, Lineas(n)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21802), n + 1, Lineas(n)))
                         End If
                     End If
 
                     If Campos(6).Length > 5 Then
                         Campos(6) = Campos(6).Substring(0, 5)
                         If Rapport Then
-                            EventLogger.AddEntry(String.Format(Traduc(21803), n + 1, Lineas(n)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21803), n + 1, Lineas(n)))
                         End If
                     End If
                     If Campos(7).Length > 10 Then
                         Campos(7) = Campos(7).Substring(0, 10)
                         If Rapport Then
-                            EventLogger.AddEntry(String.Format(Traduc(21804), n + 1, Lineas(n)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21804), n + 1, Lineas(n)))
                         End If
                     End If
                     If Campos(8).Length > 40 Then
                         Campos(8) = Campos(8).Substring(0, 40)
                         If Rapport Then
-                            EventLogger.AddEntry(String.Format(Traduc(21805), n + 1, Lineas(n)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21805), n + 1, Lineas(n)))
                         End If
                     End If
 
@@ -255,13 +255,13 @@ Partial Public Class ArticleImporter2
                                 TablaZonas.AddZonasRow(Myzona)
                             Else
                                 If Rapport Then
-                                    EventLogger.AddEntry(String.Format(Traduc(21807), n + 1, Lineas(n)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(21807), n + 1, Lineas(n)))
                                 End If
                                 Continue For
                             End If
                         Else
                             If Rapport Then
-                                EventLogger.AddEntry(String.Format(Traduc(21808), n + 1, Lineas(n)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(21808), n + 1, Lineas(n)))
                             End If
                             Continue For
                         End If
@@ -300,14 +300,14 @@ Partial Public Class ArticleImporter2
                                     TablaPoblaciones.AddPoblacionesRow(MyPoblacion)
                                 Else
                                     If Rapport Then
-                                        EventLogger.AddEntry(String.Format(Traduc(21810), n + 1, Lineas(n)))
+                                        EventLogger.WriteRapportLine(String.Format(Traduc(21810), n + 1, Lineas(n)))
                                     End If
                                     Continue For
                                 End If
                             End If
                         Else
                             If Rapport Then
-                                EventLogger.AddEntry(String.Format(Traduc(21811), n + 1, Lineas(n)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(21811), n + 1, Lineas(n)))
                             End If
                             Continue For
                         End If
@@ -382,7 +382,7 @@ Partial Public Class ArticleImporter2
 
                             Else
                                 If Rapport Then
-                                    EventLogger.AddEntry(String.Format(Traduc(21812), n + 1, Campos(0), MsgError_Alta_Calle, Lineas(n)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(21812), n + 1, Campos(0), MsgError_Alta_Calle, Lineas(n)))
                                 End If
                             End If
                         Else
@@ -410,7 +410,7 @@ Partial Public Class ArticleImporter2
                             MsgError_Alta_Calle = NewArea.ListaErroresValidacion()
                             If MsgError_Alta_Calle.Length > 0 Then
                                 If Rapport Then
-                                    EventLogger.AddEntry(String.Format(Traduc(21812), n + 1, Campos(0), MsgError_Alta_Calle, Lineas(n)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(21812), n + 1, Campos(0), MsgError_Alta_Calle, Lineas(n)))
                                 End If
                             End If
 
@@ -424,7 +424,7 @@ Partial Public Class ArticleImporter2
                             ' save is logged and the import continues with the next line.
                             If Not NewArea.Grabar(False, True, True, True) Then
                                 If Rapport Then
-                                    EventLogger.AddEntry(String.Format(Traduc(21813), (n + 1), Campos(0), Lineas(n)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(21813), (n + 1), Campos(0), Lineas(n)))
                                 End If
                             End If
                         End If
@@ -435,7 +435,7 @@ Partial Public Class ArticleImporter2
                         If Rapport = True Then
                             ' The street already exists and overwriting is not allowed, so the
                             ' line is left unchanged.
-                            EventLogger.AddEntry(String.Format(Traduc(21814), n + 1, Campos(0), Lineas(n)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21814), n + 1, Campos(0), Lineas(n)))
                         End If
                     End If
 

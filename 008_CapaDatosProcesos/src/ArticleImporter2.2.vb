@@ -24,7 +24,7 @@ Partial Public Class ArticleImporter2
             ' The file is decoded with code page 1252.
             sr = CapaUtil.zClsAplicacion.FileSystemVB6.ReadAllTextVB6(pFicheroAlternativos, 1252)
         Catch ex As Exception
-            If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7669), pFicheroAlternativos))
+            If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7669), pFicheroAlternativos))
             Exit Sub
         End Try
         ' Lines must end in CR LF; a file using bare LF arrives as one single line and fails the
@@ -42,57 +42,57 @@ Partial Public Class ArticleImporter2
             ' At least five fields are required; any fields after the fifth are ignored.
             If BwdL.GetUpperBound(0) < 4 Then
                 ' Reports use i + 1 as a 1-based line number and quote the untrimmed line.
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7670), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7670), i + 1, lines(i)))
                 Continue For
             End If
             If BwdL(0).Length < 1 OrElse BwdL(0).Length > 13 Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7671), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7671), i + 1, lines(i)))
                 Continue For
             End If
             If CapaUtil.zRutinas.IsNumericoPuro(BwdL(0)) = False Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7672), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7672), i + 1, lines(i)))
                 Continue For
             End If
             ' An over-long alternative code is cut to 20 characters and still imported; the report
             ' entry is only a warning.
             If BwdL(1).Length > 20 Then
                 BwdL(1) = BwdL(1).Substring(0, 20)
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7673), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7673), i + 1, lines(i)))
             End If
             BwdL(1) = BwdL(1).ToUpper
             Dim nCodProveedor As Decimal
             If CapaUtil.zDecimales.TryParseRenverel(BwdL(2), nCodProveedor) = False Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7674), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7674), i + 1, lines(i)))
                 Continue For
             End If
             ' The supplier code must be a whole number from 0 to 999999999, e.g. 12.5 or -3 is
             ' rejected.
             If nCodProveedor <> Int(nCodProveedor) Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7678), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7678), i + 1, lines(i)))
                 Continue For
             End If
             If nCodProveedor < 0 Or nCodProveedor > 999999999 Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7680), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7680), i + 1, lines(i)))
                 Continue For
             End If
             Dim nUnidades As Decimal
             If CapaUtil.zDecimales.TryParseRenverel(BwdL(3), nUnidades) = False Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7681), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7681), i + 1, lines(i)))
                 Continue For
             End If
             nUnidades = CapaUtil.zDecimales.FUdsAlmacen(nUnidades)
             ' Only the whole line is trimmed, so the type must be exactly "1", "2" or "3"; " 2" is
             ' rejected.
             If BwdL(4) <> "1" And BwdL(4) <> "2" And BwdL(4) <> "3" Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7682), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7682), i + 1, lines(i)))
                 Continue For
             End If
             If BwdL(1).Length = 13 AndAlso CapaUtil.zRutinas.IsNumericoPuro(BwdL(1)) = True AndAlso BwdL(4) = "1" AndAlso nCodProveedor = 0 AndAlso BwdL(1) = BwdL(0) Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7683), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7683), i + 1, lines(i)))
                 Continue For
             End If
             If (BwdL(4) = "2" Or BwdL(4) = "3") AndAlso CapaUtil.zRutinas.IsNumericoPuro(BwdL(1)) = True AndAlso BwdL(0).Length <= 13 AndAlso BwdL(1) = BwdL(0) Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7685), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7685), i + 1, lines(i)))
                 Continue For
             End If
             ' Apart from type 1 with a supplier above zero, a numeric alternative of up to 13
@@ -102,7 +102,7 @@ Partial Public Class ArticleImporter2
                     Dim nCodAlt As Decimal
                     CapaUtil.zDecimales.TryParseRenverel(BwdL(1), nCodAlt)
                     If oBkiArt.Leer(nCodAlt) = True Then
-                        If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7687), i + 1, lines(i)))
+                        If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7687), i + 1, lines(i)))
                         Continue For
                     End If
                 End If
@@ -112,7 +112,7 @@ Partial Public Class ArticleImporter2
                 Dim Condi As String = "Codigo_Alternativo = '" & BwdL(1).Replace("'", "''") & "' AND Codigo <> '" & BwdL(0) & "'"
                 oAdp.Fill(dtAlternativo, "Codigo,Linea", "Articulos_Alternativos", Condi, "", True, True, "")
                 If dtAlternativo.Rows.Count > 0 Then
-                    If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7688), i + 1, lines(i)))
+                    If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7688), i + 1, lines(i)))
                     Continue For
                 End If
             End If
@@ -121,7 +121,7 @@ Partial Public Class ArticleImporter2
             Dim Condicion As String = "Codigo_Alternativo = '" & BwdL(1).Replace("'", "''") & "' AND Codigo_Proveedor = " & BwdL(2) & " AND Codigo <> '" & BwdL(0) & "'"
             oAdp.Fill(dtAlternativo, "Codigo,Linea", "Articulos_Alternativos", Condicion, "", True, True, "")
             If dtAlternativo.Rows.Count > 0 Then
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7691), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7691), i + 1, lines(i)))
                 Continue For
             End If
             Dim CodArt As Decimal
@@ -135,7 +135,7 @@ Partial Public Class ArticleImporter2
                 ' 99999 the line is rejected.
                 Dim NuevaLinea As Decimal = oBkiAlter.Lineas_MaximoValorEntero(5, "Linea") + 1
                 If NuevaLinea > 99999 Then
-                    If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7692), i + 1, lines(i)))
+                    If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7692), i + 1, lines(i)))
                     Continue For
                 End If
                 NuevAlter.Linea = NuevaLinea
@@ -147,11 +147,11 @@ Partial Public Class ArticleImporter2
                 ' Each line is saved on its own, so lines already saved remain stored when a later
                 ' line fails.
                 If oBkiAlter.Grabar(False, True, True, True) = False Then
-                    If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7694), i + 1, lines(i), oBkiAlter.ListaErroresValidacion()))
+                    If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7694), i + 1, lines(i), oBkiAlter.ListaErroresValidacion()))
                     Continue For
                 End If
             Else
-                If pRapportaje = True Then EventLogger.bldx(String.Format(Traducs.Traducs.Traduc(7696), i + 1, lines(i)))
+                If pRapportaje = True Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7696), i + 1, lines(i)))
                 Continue For
             End If
         Next

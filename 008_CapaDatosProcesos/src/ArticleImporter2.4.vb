@@ -95,7 +95,7 @@ Partial Public Class ArticleImporter2
             strData = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(FCli, 1252)
         Catch ex As Exception
             If Rapport Then
-                EventLogger.AddLine(String.Format(Traduc(7790), FCli))
+                EventLogger.WriteRapportLine(String.Format(Traduc(7790), FCli))
             End If
             Exit Sub
         End Try
@@ -124,7 +124,7 @@ Partial Public Class ArticleImporter2
             ' bound 1 and is rejected.
             If FRDF.GetUpperBound(0) < 16 Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7791), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7791), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -134,7 +134,7 @@ Partial Public Class ArticleImporter2
             ' check, but it parses to 0 and is rejected by the range check that follows.
             If FRDF(0).Length < 1 OrElse FRDF(0).Length > 6 Then ' El codigo no puede ser mas grande de ese ya que es PK
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7792), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7792), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -142,7 +142,7 @@ Partial Public Class ArticleImporter2
 
             If Not zRutinas.IsNumericoPuro(FRDF(0)) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7793), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7793), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -150,14 +150,14 @@ Partial Public Class ArticleImporter2
 
             If Not zDecimales.TryParseRenverel(FRDF(0), FRC) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(20088), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20088), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
             End If
             If FRC < 1 Or FRC > 999999 Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(20089), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20089), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -169,21 +169,21 @@ Partial Public Class ArticleImporter2
                 ' 6, 10 for the postcode, 15 for the phones and NIF, and 60 for the e-mail.
                 FRDF(1) = FRDF(1).Substring(0, 40) ' no puede ser mas grande de ese 
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7794), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7794), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If FRDF(2).Length > 40 Then
                 FRDF(2) = FRDF(2).Substring(0, 40)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7795), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7795), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If FRDF(3).Length > 40 Then
                 FRDF(3) = FRDF(3).Substring(0, 40)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7796), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7796), LI + 1, DosFilas(LI)))
                 End If
             End If
 
@@ -192,66 +192,66 @@ Partial Public Class ArticleImporter2
                 ' the cut value.
                 FRDF(4) = FRDF(4).Substring(0, 10)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7797), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7797), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If FRDF(5).Length > 40 Then
                 FRDF(5) = FRDF(5).Substring(0, 40)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7798), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7798), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If FRDF(6).Length > 40 Then
                 FRDF(6) = FRDF(6).Substring(0, 40)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7799), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7799), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If FRDF(7).Length > 15 Then
                 FRDF(7) = FRDF(7).Substring(0, 15)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7800), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7800), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If FRDF(8).Length > 15 Then
                 FRDF(8) = FRDF(8).Substring(0, 15)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7801), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7801), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If FRDF(9).Length > 15 Then
                 FRDF(9) = FRDF(9).Substring(0, 15)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7802), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7802), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If FRDF(10).Length > 60 Then
                 FRDF(10) = FRDF(10).Substring(0, 60)
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7803), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7803), LI + 1, DosFilas(LI)))
                 End If
             End If
 
             If Not zDecimales.TryParseRenverel(FRDF(11), IncrementoPrecios) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7804), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7804), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
             Else
                 ' Rounding happens before the range check. 99.994 becomes 99.99 and is accepted,
                 ' while 99.995 becomes 100.00 and is rejected.
-                IncrementoPrecios = zDecimales.RoundBdp(IncrementoPrecios, 2, MidpointRounding.AwayFromZero)
+                IncrementoPrecios = zDecimales.RoundRenverel(IncrementoPrecios, 2, MidpointRounding.AwayFromZero)
             End If
             If IncrementoPrecios < 0 Or IncrementoPrecios > 99.99 Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7806), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7806), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -261,7 +261,7 @@ Partial Public Class ArticleImporter2
             ' fields 12 to 17, and only the value from field 17 is kept.
             If FRDF(12).Length < 1 OrElse FRDF(12).Length > 2 Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7808), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7808), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -269,7 +269,7 @@ Partial Public Class ArticleImporter2
 
             If Not zRutinas.IsNumericoPuro(FRDF(12)) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7809), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7809), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -277,7 +277,7 @@ Partial Public Class ArticleImporter2
 
             If Not zDecimales.TryParseRenverel(FRDF(12), IncrementoRecargo) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7811), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7811), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -287,7 +287,7 @@ Partial Public Class ArticleImporter2
                 If AppConfiguration.IsManagementMode() Then
                     If IncrementoRecargo = 0 Then
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7810), LI + 1, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7810), LI + 1, DosFilas(LI)))
                         End If
                         LI = LI + 1
                         Continue While
@@ -298,7 +298,7 @@ Partial Public Class ArticleImporter2
             ' Representative code, 1 to 3 digits.
             If FRDF(13).Length < 1 OrElse FRDF(13).Length > 3 Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7812), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7812), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -306,7 +306,7 @@ Partial Public Class ArticleImporter2
 
             If Not zRutinas.IsNumericoPuro(FRDF(13)) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7813), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7813), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -314,7 +314,7 @@ Partial Public Class ArticleImporter2
 
             If Not zDecimales.TryParseRenverel(FRDF(13), IncrementoRecargo) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7815), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7815), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -322,7 +322,7 @@ Partial Public Class ArticleImporter2
                 If AppConfiguration.IsManagementMode() Then
                     If IncrementoRecargo = 0 Then
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7814), LI + 1, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7814), LI + 1, DosFilas(LI)))
                         End If
                         LI = LI + 1
                         Continue While
@@ -333,7 +333,7 @@ Partial Public Class ArticleImporter2
             ' Zone code, 1 to 3 digits.
             If FRDF(14).Length < 1 OrElse FRDF(14).Length > 3 Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7816), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7816), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -341,7 +341,7 @@ Partial Public Class ArticleImporter2
 
             If Not zRutinas.IsNumericoPuro(FRDF(14)) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7817), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7817), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -349,7 +349,7 @@ Partial Public Class ArticleImporter2
 
             If Not zDecimales.TryParseRenverel(FRDF(14), IncrementoRecargo) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7819), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7819), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -357,7 +357,7 @@ Partial Public Class ArticleImporter2
                 If AppConfiguration.IsManagementMode() Then
                     If IncrementoRecargo = 0 Then
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7818), LI + 1, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7818), LI + 1, DosFilas(LI)))
                         End If
                         LI = LI + 1
                         Continue While
@@ -368,7 +368,7 @@ Partial Public Class ArticleImporter2
             ' Tax code, 1 to 2 digits. These messages also take the short tax name as an argument.
             If FRDF(15).Length < 1 OrElse FRDF(15).Length > 2 Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7821), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7821), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
                 End If
                 LI = LI + 1
                 Continue While
@@ -376,7 +376,7 @@ Partial Public Class ArticleImporter2
 
             If Not zRutinas.IsNumericoPuro(FRDF(15)) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7822), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7822), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
                 End If
                 LI = LI + 1
                 Continue While
@@ -384,7 +384,7 @@ Partial Public Class ArticleImporter2
 
             If Not zDecimales.TryParseRenverel(FRDF(15), IncrementoRecargo) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7824), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7824), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
                 End If
                 LI = LI + 1
                 Continue While
@@ -392,7 +392,7 @@ Partial Public Class ArticleImporter2
                 If AppConfiguration.IsManagementMode() Then
                     If IncrementoRecargo = 0 Then
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7823), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7823), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
                         End If
                         LI = LI + 1
                         Continue While
@@ -403,7 +403,7 @@ Partial Public Class ArticleImporter2
             ' Tariff code, 1 to 2 digits.
             If FRDF(16).Length < 1 OrElse FRDF(16).Length > 2 Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7825), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7825), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -411,7 +411,7 @@ Partial Public Class ArticleImporter2
 
             If Not zRutinas.IsNumericoPuro(FRDF(16)) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7826), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7826), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -419,7 +419,7 @@ Partial Public Class ArticleImporter2
 
             If Not zDecimales.TryParseRenverel(FRDF(16), IncrementoRecargo) Then
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7829), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7829), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -427,7 +427,7 @@ Partial Public Class ArticleImporter2
                 If AppConfiguration.IsManagementMode() Then
                     If IncrementoRecargo = 0 Then
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7828), LI + 1, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7828), LI + 1, DosFilas(LI)))
                         End If
                         LI = LI + 1
                         Continue While
@@ -440,7 +440,7 @@ Partial Public Class ArticleImporter2
             If FRDF.GetUpperBound(0) > 16 Then
                 If FRDF(17).Length < 1 OrElse FRDF(17).Length > 2 Then
                     If Rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(21880), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21880), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
                     End If
                     LI = LI + 1
                     Continue While
@@ -448,7 +448,7 @@ Partial Public Class ArticleImporter2
 
                 If Not zRutinas.IsNumericoPuro(FRDF(17)) Then
                     If Rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(21881), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21881), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
                     End If
                     LI = LI + 1
                     Continue While
@@ -456,7 +456,7 @@ Partial Public Class ArticleImporter2
 
                 If Not zDecimales.TryParseRenverel(FRDF(17), IncrementoRecargo) Then
                     If Rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(21882), LI + 1, DosFilas(LI)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21882), LI + 1, DosFilas(LI)))
                     End If
                     LI = LI + 1
                     Continue While
@@ -470,15 +470,15 @@ Partial Public Class ArticleImporter2
             If FRDF.GetUpperBound(0) > 17 Then
                 If Not zDecimales.TryParseRenverel(FRDF(18), ValorTemp) Then
                     If Rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(21883), LI + 1, DosFilas(LI)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(21883), LI + 1, DosFilas(LI)))
                     End If
                     LI = LI + 1
                     Continue While
                 Else
-                    ValorTemp = zDecimales.RoundBdp(ValorTemp, 2, MidpointRounding.AwayFromZero)
+                    ValorTemp = zDecimales.RoundRenverel(ValorTemp, 2, MidpointRounding.AwayFromZero)
                     If ValorTemp < 0 Or ValorTemp > 999999999.99 Then
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(21884), LI + 1, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21884), LI + 1, DosFilas(LI)))
                         End If
                         LI = LI + 1
                         Continue While
@@ -503,7 +503,7 @@ Partial Public Class ArticleImporter2
                         TTCs.AddTipos_ClientesRow(RTCs)
                     Else
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(21885), LI + 1, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21885), LI + 1, DosFilas(LI)))
                         End If
                         LI = LI + 1
                         Continue While
@@ -537,14 +537,14 @@ Partial Public Class ArticleImporter2
                         TDPo.AddPoblacionesRow(DFRP)
                     Else
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7831), LI + 1, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7831), LI + 1, DosFilas(LI)))
                         End If
                         LI = LI + 1
                         Continue While
                     End If
                 Else
                     If Rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7833), LI + 1, DosFilas(LI)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7833), LI + 1, DosFilas(LI)))
                     End If
                     LI = LI + 1
                     Continue While
@@ -570,14 +570,14 @@ ClienteSinPoblacion:
                             TDPF.AddFormasDePagoRow(DFRFP)
                         Else
                             If Rapport Then
-                                EventLogger.AddLine(String.Format(Traduc(7836), LI + 1, DosFilas(LI)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7836), LI + 1, DosFilas(LI)))
                             End If
                             LI = LI + 1
                             Continue While
                         End If
                     Else
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7837), LI + 1, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7837), LI + 1, DosFilas(LI)))
                         End If
                         LI = LI + 1
                         Continue While
@@ -591,7 +591,7 @@ ClienteSinPoblacion:
             If AppConfiguration.IsManagementMode() AndAlso TRepr.FindByCodigo(CDec(FRDF(13))) Is Nothing Then
                 ' No existe el representante. 
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7839), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7839), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -600,7 +600,7 @@ ClienteSinPoblacion:
             If AppConfiguration.IsManagementMode() AndAlso TZonas.FindByCodigo(CDec(FRDF(14))) Is Nothing Then
                 ' No existe la zona
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7840), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7840), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -609,7 +609,7 @@ ClienteSinPoblacion:
             If AppConfiguration.IsManagementMode() AndAlso TRIVA.FindByCodigo(CDec(FRDF(15))) Is Nothing Then
                 ' No existe el iva
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7842), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7842), LI + 1, DosFilas(LI), AppState.GeneralParams.Nombre_Impuesto_Corto))
                 End If
                 LI = LI + 1
                 Continue While
@@ -618,7 +618,7 @@ ClienteSinPoblacion:
             If AppConfiguration.IsManagementMode() AndAlso TMMT.FindByCodigo(CDec(FRDF(16))) Is Nothing Then
                 ' No existe la Tarifas
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7843), LI + 1, DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7843), LI + 1, DosFilas(LI)))
                 End If
                 LI = LI + 1
                 Continue While
@@ -686,7 +686,7 @@ ClienteSinPoblacion:
                         TDP.AddClientesRow(DFRC)
                     Else
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7845), LI + 1, FRDF(0), RETGR, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7845), LI + 1, FRDF(0), RETGR, DosFilas(LI)))
                         End If
                     End If
                 Else ' Existe el cliente y se tiene que sobreescribir
@@ -724,7 +724,7 @@ ClienteSinPoblacion:
                     ' database row stays as it was.
                     If RETGR.Length > 0 Then
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7845), LI + 1, FRDF(0), RETGR, DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7845), LI + 1, FRDF(0), RETGR, DosFilas(LI)))
                         End If
                     End If
                 End If
@@ -734,14 +734,14 @@ ClienteSinPoblacion:
                 If RETGR = "" Then
                     If aG.Grabar(False, True, True, True) = False Then
                         If Rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7850), LI + 1, FRDF(0), DosFilas(LI)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7850), LI + 1, FRDF(0), DosFilas(LI)))
                         End If
                     End If
                 End If
 
             Else
                 If Rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7851), LI + 1, FRDF(0), DosFilas(LI)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7851), LI + 1, FRDF(0), DosFilas(LI)))
                 End If
             End If
 

@@ -52,7 +52,7 @@ Partial Public Class ArticleImporter2
                 contenido = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(ficheroProveedores, 1252)
             Catch ex As Exception
                 If rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7856), ficheroProveedores))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7856), ficheroProveedores))
                 End If
                 Exit Sub
             End Try
@@ -82,7 +82,7 @@ Partial Public Class ArticleImporter2
                 If campos.GetUpperBound(0) < 12 Then
                     'Si faltan campos no se importa el Proveedor 
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7859), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7859), i + 1, lineas(i)))
                     End If
                     Continue For
                 End If
@@ -92,25 +92,25 @@ Partial Public Class ArticleImporter2
                 ' parse to 0.
                 If campos(0).Length < 1 OrElse campos(0).Length > 9 Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7860), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7860), i + 1, lineas(i)))
                     End If
                     Continue For
                 ElseIf Not zRutinas.IsNumericoPuro(campos(0)) Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7861), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7861), i + 1, lineas(i)))
                     End If
                     Continue For
                 Else
                     Dim codigo As Decimal
                     If Not zDecimales.TryParseRenverel(campos(0), codigo) Then
                         If rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(20092), i + 1, lineas(i)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(20092), i + 1, lineas(i)))
                         End If
                         Continue For
 
                     ElseIf codigo < 1 Or codigo > 999999999 Then
                         If rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(20093), i + 1, lineas(i)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(20093), i + 1, lineas(i)))
                         End If
                         Continue For
                     End If
@@ -121,13 +121,13 @@ Partial Public Class ArticleImporter2
                 If campos(1).Length > 40 Then
                     campos(1) = campos(1).Substring(0, 40)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7863), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7863), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(2).Length > 40 Then
                     campos(2) = campos(2).Substring(0, 40)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7866), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7866), i + 1, lineas(i)))
                     End If
                 End If
                 ' The code is cut before it is looked up and before any postal code is created, so
@@ -135,49 +135,49 @@ Partial Public Class ArticleImporter2
                 If campos(3).Length > 10 Then
                     campos(3) = campos(3).Substring(0, 10)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7868), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7868), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(4).Length > 40 Then
                     campos(4) = campos(4).Substring(0, 40)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7870), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7870), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(5).Length > 40 Then
                     campos(5) = campos(5).Substring(0, 40)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7872), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7872), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(6).Length > 15 Then
                     campos(6) = campos(6).Substring(0, 15)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7874), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7874), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(7).Length > 30 Then
                     campos(7) = campos(7).Substring(0, 30)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7875), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7875), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(8).Length > 30 Then
                     campos(8) = campos(8).Substring(0, 30)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7876), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7876), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(9).Length > 60 Then
                     campos(9) = campos(9).Substring(0, 60)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7877), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7877), i + 1, lineas(i)))
                     End If
                 End If
                 Dim dto As Decimal
                 If Not zDecimales.TryParseRenverel(campos(10), dto) Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7878), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7878), i + 1, lineas(i)))
                     End If
                     Continue For
 
@@ -185,10 +185,10 @@ Partial Public Class ArticleImporter2
                     ' The discount is rounded to two decimals, with midpoints away from zero,
                     ' before the range check. For example, 12.345 becomes 12.35, and the rounded
                     ' value is the one stored.
-                    dto = zDecimales.RoundBdp(dto, 2, MidpointRounding.AwayFromZero)
+                    dto = zDecimales.RoundRenverel(dto, 2, MidpointRounding.AwayFromZero)
                     If dto < 0 Or dto > 99.99 Then
                         If rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7879), i + 1, lineas(i)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7879), i + 1, lineas(i)))
                         End If
                         Continue For
                     End If
@@ -196,24 +196,24 @@ Partial Public Class ArticleImporter2
                 Dim fp As Decimal
                 If Not zDecimales.TryParseRenverel(campos(11), fp) Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7880), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7880), i + 1, lineas(i)))
                     End If
                     Continue For
                 ElseIf Int(fp) <> fp Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7881), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7881), i + 1, lineas(i)))
                     End If
                     Continue For
                 ElseIf fp < 1 Or fp > 99 Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7882), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7882), i + 1, lineas(i)))
                     End If
                     Continue For
                 End If
                 ' The comparison is exact and case-sensitive: "s", "n" or "S " are all rejected.
                 If campos(12) <> "S" And campos(12) <> "N" Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7883), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7883), i + 1, lineas(i)))
                     End If
                     Continue For
                 End If
@@ -241,14 +241,14 @@ Partial Public Class ArticleImporter2
                                 dtpo.AddPoblacionesRow(drPobProv)
                             Else
                                 If rapport Then
-                                    EventLogger.AddLine(String.Format(Traduc(7884), i + 1, lineas(i)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7884), i + 1, lineas(i)))
                                 End If
                                 Continue For
                             End If
                         End If
                     Else
                         If rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7885), i + 1, lineas(i)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7885), i + 1, lineas(i)))
                         End If
                         Continue For
                     End If
@@ -268,13 +268,13 @@ Partial Public Class ArticleImporter2
                             dtfp.AddFormasDePagoRow(drFP)
                         Else
                             If rapport Then
-                                EventLogger.AddLine(String.Format(Traduc(7886), i + 1, lineas(i)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7886), i + 1, lineas(i)))
                             End If
                             Continue For
                         End If
                     Else
                         If rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7887), i + 1, lineas(i)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7887), i + 1, lineas(i)))
                         End If
                         Continue For
                     End If
@@ -326,7 +326,7 @@ Partial Public Class ArticleImporter2
                             dsAyPro.AddProveedoresRow(drAyPro)
                         Else
                             If rapport Then
-                                EventLogger.AddLine(String.Format(Traduc(7891), i + 1, campos(0), errores, lineas(i)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7891), i + 1, campos(0), errores, lineas(i)))
                             End If
                         End If
                     Else
@@ -352,7 +352,7 @@ Partial Public Class ArticleImporter2
                         errores = btProveedores.ListaErroresValidacion
                         If errores.Length > 0 Then
                             If rapport Then
-                                EventLogger.AddLine(String.Format(Traduc(7891), i + 1, campos(0), errores, lineas(i)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7891), i + 1, campos(0), errores, lineas(i)))
                             End If
                         End If
                     End If
@@ -360,14 +360,14 @@ Partial Public Class ArticleImporter2
                     If errores = "" Then
                         If btProveedores.Grabar(False, True, True, True) = False Then
                             If rapport Then
-                                EventLogger.AddLine(String.Format(Traduc(7900), i + 1, campos(0), lineas(i)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7900), i + 1, campos(0), lineas(i)))
                             End If
                         End If
                     End If
 
                 Else
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7905), i + 1, campos(0), lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7905), i + 1, campos(0), lineas(i)))
                     End If
                 End If
             Next
@@ -411,7 +411,7 @@ Partial Public Class ArticleImporter2
                 contenido = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(ficheroCamareros, 1252)
             Catch ex As Exception
                 If rapport Then
-                    EventLogger.AddLine(String.Format(Traduc(7907), ficheroCamareros))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7907), ficheroCamareros))
                 End If
                 Exit Sub
             End Try
@@ -430,7 +430,7 @@ Partial Public Class ArticleImporter2
                 If campos.GetUpperBound(0) < 8 Then
                     'Si faltan campos no se importa el camarero
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7908), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7908), i + 1, lineas(i)))
                     End If
                     Continue For
                 End If
@@ -439,17 +439,17 @@ Partial Public Class ArticleImporter2
                 ' such as "000000" is rejected by the check below.
                 If campos(0).Length < 1 OrElse campos(0).Length > 6 Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7909), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7909), i + 1, lineas(i)))
                     End If
                     Continue For
                 ElseIf Not zRutinas.IsNumericoPuro(campos(0)) Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7911), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7911), i + 1, lineas(i)))
                     End If
                     Continue For
                 ElseIf CDec(campos(0)) <= 0 Then
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(20094), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(20094), i + 1, lineas(i)))
                     End If
                     Continue For
                 End If
@@ -457,13 +457,13 @@ Partial Public Class ArticleImporter2
                 If campos(1).Length > 40 Then
                     campos(1) = campos(1).Substring(0, 40)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7912), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7912), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(2).Length > 40 Then
                     campos(2) = campos(2).Substring(0, 40)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7913), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7913), i + 1, lineas(i)))
                     End If
                 End If
                 ' The code is cut before lookup, so creation and matching both use the first 10
@@ -471,37 +471,37 @@ Partial Public Class ArticleImporter2
                 If campos(3).Length > 10 Then
                     campos(3) = campos(3).Substring(0, 10)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7914), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7914), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(4).Length > 40 Then
                     campos(4) = campos(4).Substring(0, 40)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7915), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7915), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(5).Length > 15 Then
                     campos(5) = campos(5).Substring(0, 15)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7916), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7916), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(6).Length > 15 Then
                     campos(6) = campos(6).Substring(0, 15)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7917), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7917), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(7).Length > 15 Then
                     campos(7) = campos(7).Substring(0, 15)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7918), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7918), i + 1, lineas(i)))
                     End If
                 End If
                 If campos(8).Length > 60 Then
                     campos(8) = campos(8).Substring(0, 60)
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7919), i + 1, lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7919), i + 1, lineas(i)))
                     End If
                 End If
                 Dim drPob As DsPoblaciones.PoblacionesRow
@@ -526,14 +526,14 @@ Partial Public Class ArticleImporter2
                                 dsPob.AddPoblacionesRow(drPob)
                             Else
                                 If rapport Then
-                                    EventLogger.AddLine(String.Format(Traduc(7920), i + 1, lineas(i)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7920), i + 1, lineas(i)))
                                 End If
                                 Continue For
                             End If
                         End If
                     Else
                         If rapport Then
-                            EventLogger.AddLine(String.Format(Traduc(7921), i + 1, lineas(i)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7921), i + 1, lineas(i)))
                         End If
                         Continue For
                     End If
@@ -573,7 +573,7 @@ Partial Public Class ArticleImporter2
                             dsAyCam.AddCamarerosRow(drAyCam)
                         Else
                             If rapport Then
-                                EventLogger.AddLine(String.Format(Traduc(7922), i + 1, campos(0), errores, lineas(i)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7922), i + 1, campos(0), errores, lineas(i)))
                             End If
                         End If
                     Else
@@ -589,7 +589,7 @@ Partial Public Class ArticleImporter2
                         errores = btCamareros.ListaErroresValidacion
                         If errores.Length > 0 Then
                             If rapport Then
-                                EventLogger.AddLine(String.Format(Traduc(7922), i + 1, campos(0), errores, lineas(i)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7922), i + 1, campos(0), errores, lineas(i)))
                             End If
                         End If
                     End If
@@ -598,14 +598,14 @@ Partial Public Class ArticleImporter2
                     If errores = "" Then
                         If btCamareros.Grabar(False, True, True, True) = False Then
                             If rapport Then
-                                EventLogger.AddLine(String.Format(Traduc(7923), i + 1, campos(0), lineas(i)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7923), i + 1, campos(0), lineas(i)))
                             End If
                         End If
                     End If
 
                 Else
                     If rapport Then
-                        EventLogger.AddLine(String.Format(Traduc(7924), i + 1, campos(0), lineas(i)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7924), i + 1, campos(0), lineas(i)))
                     End If
                 End If
             Next

@@ -100,7 +100,7 @@ Partial Public Class ArticleImporter2
             Catch ex As Exception
 
                 If d Then
-                    EventLogger.AddLine(String.Format(Traduc(7925), p))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7925), p))
                 End If
 
                 Exit Sub
@@ -127,7 +127,7 @@ Partial Public Class ArticleImporter2
                     If y.GetUpperBound(0) < 9 Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7926), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7926), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -138,7 +138,7 @@ Partial Public Class ArticleImporter2
                     If y(0).Length < 1 OrElse y(0).Length > 6 Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7927), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7927), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -147,7 +147,7 @@ Partial Public Class ArticleImporter2
                     If Not IsNumericoPuro(y(0)) Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7928), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7928), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -156,7 +156,7 @@ Partial Public Class ArticleImporter2
                     If Not TryParseRenverel(y(0), dz) Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(20090), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(20090), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -168,7 +168,7 @@ Partial Public Class ArticleImporter2
                         'clientes entre 1 y 999999
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(20091), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(20091), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -181,7 +181,7 @@ Partial Public Class ArticleImporter2
                         ' and 3 to 9, so a 45-character name keeps its first 40.
                         y(1) = y(1).Substring(0, 40)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7929), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7929), z + 1, x(z)))
                         End If
 
                     End If
@@ -190,7 +190,7 @@ Partial Public Class ArticleImporter2
                     If y(2).Length < 1 OrElse y(2).Length > 6 Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7930), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7930), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -199,7 +199,7 @@ Partial Public Class ArticleImporter2
                     If Not IsNumericoPuro(y(2)) Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7931), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7931), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -210,7 +210,7 @@ Partial Public Class ArticleImporter2
                     If Not TryParseRenverel(y(2), dp) Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7931), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7931), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -220,7 +220,7 @@ Partial Public Class ArticleImporter2
                     If y(3).Length > 40 Then
                         y(3) = y(3).Substring(0, 40)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7932), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7932), z + 1, x(z)))
                         End If
                     End If
 
@@ -228,7 +228,7 @@ Partial Public Class ArticleImporter2
                     If y(4).Length > 20 Then
                         y(4) = y(4).Substring(0, 20)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7933), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7933), z + 1, x(z)))
                         End If
                     End If
 
@@ -238,7 +238,7 @@ Partial Public Class ArticleImporter2
                         ' new town use the 10-character value.
                         y(5) = y(5).Substring(0, 10)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7934), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7934), z + 1, x(z)))
                         End If
                     End If
 
@@ -246,7 +246,7 @@ Partial Public Class ArticleImporter2
                     If y(6).Length > 40 Then
                         y(6) = y(6).Substring(0, 40)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7935), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7935), z + 1, x(z)))
                         End If
                     End If
 
@@ -254,7 +254,7 @@ Partial Public Class ArticleImporter2
                     If y(7).Length > 15 Then
                         y(7) = y(7).Substring(0, 15)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7936), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7936), z + 1, x(z)))
                         End If
                     End If
 
@@ -262,7 +262,7 @@ Partial Public Class ArticleImporter2
                     If y(8).Length > 15 Then
                         y(8) = y(8).Substring(0, 15)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7937), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7937), z + 1, x(z)))
                         End If
                     End If
 
@@ -270,7 +270,7 @@ Partial Public Class ArticleImporter2
                     If y(9).Length > 15 Then
                         y(9) = y(9).Substring(0, 15)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7938), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7938), z + 1, x(z)))
                         End If
                     End If
 
@@ -304,7 +304,7 @@ Partial Public Class ArticleImporter2
                                     dtPoblaciones.AddPoblacionesRow(drPoblacion)
                                 Else
                                     If d Then
-                                        EventLogger.AddLine(String.Format(Traduc(7939), z + 1, x(z)))
+                                        EventLogger.WriteRapportLine(String.Format(Traduc(7939), z + 1, x(z)))
                                     End If
                                     Continue For
                                 End If
@@ -312,7 +312,7 @@ Partial Public Class ArticleImporter2
                         Else
                             'falta la poblacion
                             If d Then
-                                EventLogger.AddLine(String.Format(Traduc(7940), z + 1, x(z)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7940), z + 1, x(z)))
                             End If
                             Continue For
                         End If
@@ -355,14 +355,14 @@ Partial Public Class ArticleImporter2
                                 dtCalles.AddCallesRow(drCalle)
                             Else
                                 If d Then
-                                    EventLogger.AddLine(String.Format(Traduc(7942), z + 1, x(z)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7942), z + 1, x(z)))
                                 End If
                                 Continue For
                             End If
                         Else
                             'falta la calle
                             If d Then
-                                EventLogger.AddLine(String.Format(Traduc(7943), z + 1, x(z)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(7943), z + 1, x(z)))
                             End If
                             Continue For
                         End If
@@ -452,7 +452,7 @@ Partial Public Class ArticleImporter2
                                 dTClientes_SDO.AddClientes_SDORow(drNew)
                             Else
                                 If d Then
-                                    EventLogger.AddLine(String.Format(Traduc(7944), z + 1, y(0), cpoBlo, x(z)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7944), z + 1, y(0), cpoBlo, x(z)))
                                 End If
                             End If
 
@@ -511,7 +511,7 @@ Partial Public Class ArticleImporter2
                             cpoBlo = cliente.ListaErroresValidacion
                             If cpoBlo.Length > 0 Then
                                 If d Then
-                                    EventLogger.AddLine(String.Format(Traduc(7944), z + 1, y(0), cpoBlo, x(z)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7944), z + 1, y(0), cpoBlo, x(z)))
                                 End If
 
                             End If
@@ -523,7 +523,7 @@ Partial Public Class ArticleImporter2
                             If Not cliente.Grabar(False, True, True, True) Then
 
                                 If d Then
-                                    EventLogger.AddLine(String.Format(Traduc(7946), z + 1, y(0), x(z)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7946), z + 1, y(0), x(z)))
                                 End If
                             End If
                         End If
@@ -531,7 +531,7 @@ Partial Public Class ArticleImporter2
                     Else
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7948), z + 1, y(0), x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7948), z + 1, y(0), x(z)))
                         End If
 
                     End If
@@ -642,7 +642,7 @@ Partial Public Class ArticleImporter2
                     If ta_Puntos_Clientes.ErrorDescripcion <> "" OrElse dTPuntos_Clientes Is Nothing Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7952)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7952)))
                         End If
                         Exit Sub
 
@@ -651,7 +651,7 @@ Partial Public Class ArticleImporter2
                     If ta_Puntos_Historico.ErrorDescripcion <> "" OrElse dTPuntos_Historico Is Nothing Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7954)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7954)))
                         End If
                         Exit Sub
 
@@ -660,7 +660,7 @@ Partial Public Class ArticleImporter2
                     If ta_Puntos_Manuales.ErrorDescripcion <> "" OrElse dTPuntos_Manuales Is Nothing Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(21120)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21120)))
                         End If
                         Exit Sub
 
@@ -669,7 +669,7 @@ Partial Public Class ArticleImporter2
                 Else
 
                     If d Then
-                        EventLogger.AddLine(String.Format(Traduc(7955)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7955)))
                     End If
                     Exit Sub
 
@@ -678,7 +678,7 @@ Partial Public Class ArticleImporter2
             Catch ex As Exception
 
                 If d Then
-                    EventLogger.AddLine(String.Format(Traduc(7955)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7955)))
                 End If
                 Exit Sub
 
@@ -691,7 +691,7 @@ Partial Public Class ArticleImporter2
             Catch ex As Exception
 
                 If d Then
-                    EventLogger.AddLine(String.Format(Traduc(7958), k))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7958), k))
                 End If
 
                 Exit Sub
@@ -717,7 +717,7 @@ Partial Public Class ArticleImporter2
                     If y.GetUpperBound(0) < 2 Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7961), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7961), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -727,7 +727,7 @@ Partial Public Class ArticleImporter2
                     If y(0).Length < 1 OrElse y(0).Length > 6 Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7963), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7963), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -738,7 +738,7 @@ Partial Public Class ArticleImporter2
                     If Not IsNumericoPuro(y(0)) Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7966), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7966), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -749,7 +749,7 @@ Partial Public Class ArticleImporter2
                         ' The reason is cut to 40 characters and the line is still imported.
                         y(1) = y(1).Substring(0, 40)
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(21121), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21121), z + 1, x(z)))
                         End If
                     End If
 
@@ -757,7 +757,7 @@ Partial Public Class ArticleImporter2
                     If Not TryParseRenverel(y(2), s) Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(7971), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(7971), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -778,7 +778,7 @@ Partial Public Class ArticleImporter2
                     If dli Is Nothing Then
 
                         If d Then
-                            EventLogger.AddLine(String.Format(Traduc(21122), z + 1, x(z)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(21122), z + 1, x(z)))
                         End If
                         Continue For
 
@@ -846,7 +846,7 @@ Partial Public Class ArticleImporter2
                             Catch ex As Exception
 
                                 If d Then
-                                    EventLogger.AddLine(String.Format(Traduc(7974), z + 1, x(z)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(7974), z + 1, x(z)))
                                 End If
 
                             End Try
@@ -907,7 +907,7 @@ Partial Public Class ArticleImporter2
                                     dTPuntos_Historico.AddPuntos_HistoricoRow(drPuntos_Historico)
                                 Catch ex As Exception
                                     If d Then
-                                        EventLogger.AddLine(String.Format(Traduc(7974), z + 1, x(z)))
+                                        EventLogger.WriteRapportLine(String.Format(Traduc(7974), z + 1, x(z)))
                                     End If
                                 End Try
                             Next
@@ -931,14 +931,14 @@ Partial Public Class ArticleImporter2
 
                         ' These two report lines are added without checking d, unlike the rest of
                         ' the method.
-                        EventLogger.AddLine(String.Format(Traduc(7978), z + 1, x(z)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(7978), z + 1, x(z)))
 
                     End If
 
 
                 Catch ex As Exception
 
-                    EventLogger.AddLine(String.Format(Traduc(7978), z + 1, x(z)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(7978), z + 1, x(z)))
 
                 End Try
             Next

@@ -121,7 +121,7 @@ Partial Public Class ArticleImporter2
                 ' logged and nothing is imported.
                 Texto = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(ArchivoArticulos, 1252)
             Catch ex As Exception
-                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14625), ArchivoArticulos))
+                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14625), ArchivoArticulos))
                 Exit Sub
             End Try
             ' Trailing CR and LF characters are removed first, so the split does not end in empty
@@ -133,14 +133,14 @@ Partial Public Class ArticleImporter2
             tError = ValidateContent(Texto)
             If tError <> "" Then
                 If qUIER Then
-                    EventLogger.AddLogLine(String.Format(tError))
+                    EventLogger.WriteRapportLine(String.Format(tError))
                 End If
                 Exit Sub
             End If
             tError = ValidateLineFormat(Texto, CaracterSeparador)
             If tError <> "" Then
                 If qUIER Then
-                    EventLogger.AddLogLine(String.Format(tError))
+                    EventLogger.WriteRapportLine(String.Format(tError))
                 End If
                 Exit Sub
             End If
@@ -159,7 +159,7 @@ Partial Public Class ArticleImporter2
                         ' header here, and the second pass refuses it again.
                         If Datos(37) <> "S" AndAlso Datos(37) <> "N" Then
                             If qUIER Then
-                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14626), reg + 1, LineasArchivo(reg)))
+                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14626), reg + 1, LineasArchivo(reg)))
                             End If
                         Else
 
@@ -181,14 +181,14 @@ Partial Public Class ArticleImporter2
                             ' skipped in the second pass unless ForzarError is already set.
                             If Articulo = True And Datos(37) = "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14626), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14626), reg + 1, LineasArchivo(reg)))
                                 End If
                             Else
 
                                 ' A header needs indices 0 to 47, that is, 48 fields. A shorter
                                 ' header is logged and not listed.
                                 If Datos.GetUpperBound(0) < 47 Then
-                                    If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14627), reg + 1, LineasArchivo(reg)))
+                                    If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14627), reg + 1, LineasArchivo(reg)))
                                 Else
                                     ' ArticulosTemporada is True only for codes that were not yet
                                     ' in the catalogue when the file was read.
@@ -245,14 +245,14 @@ Partial Public Class ArticleImporter2
                             'Comprobamos nulidad
                             If Datos(1).Length < 1 OrElse Datos(1).Length > 13 Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14628), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14628), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                                 'Comprobamos aleatoridad
                             ElseIf Not zRutinas.IsNumericoPuro(Datos(1)) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14629), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14629), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
@@ -265,46 +265,46 @@ Partial Public Class ArticleImporter2
                             ' columns 21 to 23 at 7, columns 31 to 36 at 30, and column 39 at 30.
                             If Datos(2).Length > 40 Then
                                 Datos(2) = Datos(2).Substring(0, 40)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14630), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14630), reg + 1, LineasArchivo(reg)))
                             End If
                             'Comprobamos que es un decimal correcto.
                             If Not zDecimales.TryParseRenverel(Datos(3), idFamilia) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14631), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14631), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf idFamilia <> Int(idFamilia) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14632), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14632), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf idFamilia < 0 Or idFamilia > 999 Then
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(7615), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(7615), reg + 1, LineasArchivo(reg)))
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(4), idSubFamilia) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14633), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14633), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf idSubFamilia <> Int(idSubFamilia) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14634), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14634), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf idSubFamilia < 0 Or idSubFamilia > 999 Then
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14635), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14635), reg + 1, LineasArchivo(reg)))
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(5), UPC) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14636), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14636), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
@@ -316,74 +316,74 @@ Partial Public Class ArticleImporter2
                             ' rounded value is then matched exactly against the stored rates.
                             If Not zDecimales.TryParseRenverel(Datos(6), IVAC) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14637), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14637), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf IVAC < 0 Or IVAC > 100 Then
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14638), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14638), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             Else
-                                IVAC = RoundBdp(IVAC, 2, MidpointRounding.AwayFromZero)
+                                IVAC = RoundRenverel(IVAC, 2, MidpointRounding.AwayFromZero)
                             End If
                             ' S/N flags are compared exactly and case-sensitively, so a lowercase
                             ' s or n is refused.
                             If Datos(7) <> "S" And Datos(7) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14639), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14639), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(8), idDepartamento) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14640), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14640), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf idDepartamento <> Int(idDepartamento) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14641), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14641), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf idDepartamento < 0 Or idDepartamento > 999 Then
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14642), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14642), reg + 1, LineasArchivo(reg)))
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(9), PVP1) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14643), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14643), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(10), PVP2) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14644), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14644), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(11), PVP3) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14645), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14645), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(12), PVP4) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14646), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14646), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(13), PVP5) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14647), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14647), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
@@ -394,79 +394,79 @@ Partial Public Class ArticleImporter2
                             End If
                             If Not zDecimales.TryParseRenverel(Datos(14), IVAV) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14648), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14648), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf IVAV < 0 Or IVAV > 100 Then
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14649), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14649), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             Else
-                                IVAV = RoundBdp(IVAV, 2, MidpointRounding.AwayFromZero)
+                                IVAV = RoundRenverel(IVAV, 2, MidpointRounding.AwayFromZero)
                             End If
                             If Datos(15) <> "S" And Datos(15) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14650), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14650), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(16) <> "S" And Datos(16) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14651), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14651), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(17) <> "S" And Datos(17) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14652), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14652), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(18).Length > 10 Then
                                 Datos(18) = Datos(18).Substring(0, 10)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14653), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14653), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(19).Length > 40 Then
                                 Datos(19) = Datos(19).Substring(0, 40)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14654), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14654), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(20).Length > 40 Then
                                 Datos(20) = Datos(20).Substring(0, 40)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14655), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14655), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(21).Length > 7 Then
                                 Datos(21) = Datos(21).Substring(0, 7)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14656), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14656), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(22).Length > 7 Then
                                 Datos(22) = Datos(22).Substring(0, 7)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14657), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14657), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(23).Length > 7 Then
                                 Datos(23) = Datos(23).Substring(0, 7)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14658), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14658), reg + 1, LineasArchivo(reg)))
                             End If
                             ' The supplier must be a whole number from 0 to 999999999. A value of
                             ' 0 means no supplier and skips the supplier lookup below.
                             If Not zDecimales.TryParseRenverel(Datos(24), idProveedor) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14659), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14659), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf idProveedor <> Int(idProveedor) Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14660), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14660), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             ElseIf idProveedor < 0 Or idProveedor > 999999999 Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14661), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14661), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
@@ -474,73 +474,73 @@ Partial Public Class ArticleImporter2
 
                             If Datos(25) <> "S" And Datos(25) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14662), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14662), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(26) <> "S" And Datos(26) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14663), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14663), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(27) <> "S" And Datos(27) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14664), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14664), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(28) <> "S" And Datos(28) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14665), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14665), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(29) <> "S" And Datos(29) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14666), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14666), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(30) <> "S" And Datos(30) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14667), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14667), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
                             If Datos(31).Length > 30 Then
                                 Datos(31) = Datos(31).Substring(0, 30)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14668), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14668), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(32).Length > 30 Then
                                 Datos(32) = Datos(32).Substring(0, 30)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14669), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14669), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(33).Length > 30 Then
                                 Datos(33) = Datos(33).Substring(0, 30)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14670), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14670), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(34).Length > 30 Then
                                 Datos(34) = Datos(34).Substring(0, 30)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14671), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14671), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(35).Length > 30 Then
                                 Datos(35) = Datos(35).Substring(0, 30)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14672), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14672), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(36).Length > 30 Then
                                 Datos(36) = Datos(36).Substring(0, 30)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14673), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14673), reg + 1, LineasArchivo(reg)))
                             End If
                             If Datos(37) <> "S" And Datos(37) <> "N" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14674), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14674), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
@@ -551,7 +551,7 @@ Partial Public Class ArticleImporter2
                             idArticuloTyC = Datos(38).Trim
                             If idArticuloTyC.Length > 10 Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14675), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14675), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
@@ -559,7 +559,7 @@ Partial Public Class ArticleImporter2
 
                             If Datos(39).Length > 30 Then
                                 Datos(39) = Datos(39).Substring(0, 30)
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14676), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14676), reg + 1, LineasArchivo(reg)))
                             End If
 
                             ' Column 40 gives the number of variant dimensions, as the exact
@@ -567,7 +567,7 @@ Partial Public Class ArticleImporter2
                             ' NumDefTyC holds the same count as a number.
                             If Datos(40) <> "0" And Datos(40) <> "1" And Datos(40) <> "2" And Datos(40) <> "3" Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14677), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14677), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
@@ -580,7 +580,7 @@ Partial Public Class ArticleImporter2
                                     ' it on, column 37 must be S, for new and existing articles
                                     ' alike. A refused header is logged and its lines are skipped.
                                     If (Not AppConfig.ImportOptions.AllowTyCOverwrite AndAlso Articulo <> False) OrElse (AppConfig.ImportOptions.AllowTyCOverwrite AndAlso Datos(37) = "N") Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format("EN LA FILA {0} DEL ARCHIVO DE ARTÍCULOS DE TALLA Y COLOR, NO ES POSIBLE SOBRESCRIBIR EL ARTÍCULO", reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format("EN LA FILA {0} DEL ARCHIVO DE ARTÍCULOS DE TALLA Y COLOR, NO ES POSIBLE SOBRESCRIBIR EL ARTÍCULO", reg + 1, LineasArchivo(reg)))
                                         ErrorEnCabeceraxx = True
                                         Continue For
                                     End If
@@ -592,13 +592,13 @@ Partial Public Class ArticleImporter2
                                 ' or N in column 41.
                                 If idArticuloTyC = "" Then
                                     If qUIER Then
-                                        EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14678), reg + 1, LineasArchivo(reg)))
+                                        EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14678), reg + 1, LineasArchivo(reg)))
                                     End If
                                     ErrorEnCabeceraxx = True
                                     Continue For
                                 ElseIf Datos(41) <> "S" And Datos(41) <> "N" Then
                                     If qUIER Then
-                                        EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14679), reg + 1, LineasArchivo(reg)))
+                                        EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14679), reg + 1, LineasArchivo(reg)))
                                     End If
                                     ErrorEnCabeceraxx = True
                                     Continue For
@@ -610,19 +610,19 @@ Partial Public Class ArticleImporter2
                                     If Datos(42).Length > 10 Then
                                         Datos(42) = Datos(42).Substring(0, 10)
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14680), reg + 1, LineasArchivo(reg)))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14680), reg + 1, LineasArchivo(reg)))
                                         End If
                                     End If
                                     If Datos(43).Length > 10 Then
                                         Datos(43) = Datos(43).Substring(0, 10)
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14681), reg + 1, LineasArchivo(reg)))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14681), reg + 1, LineasArchivo(reg)))
                                         End If
                                     End If
                                     If Datos(44).Length > 10 Then
                                         Datos(44) = Datos(44).Substring(0, 10)
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14682), reg + 1, LineasArchivo(reg)))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14682), reg + 1, LineasArchivo(reg)))
                                         End If
                                     End If
                                     ' Exactly the first N names in columns 42 to 44 must be
@@ -630,19 +630,19 @@ Partial Public Class ArticleImporter2
                                     ' and 43 need a name and column 44 must be blank.
                                     If Datos(40) = "1" And (Datos(42) = "" Or Datos(43) <> "" Or Datos(44) <> "") Then
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14683), reg + 1, LineasArchivo(reg)))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14683), reg + 1, LineasArchivo(reg)))
                                         End If
                                         ErrorEnCabeceraxx = True
                                         Continue For
                                     ElseIf Datos(40) = "2" And (Datos(42) = "" Or Datos(43) = "" Or Datos(44) <> "") Then
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14683), reg + 1, LineasArchivo(reg)))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14683), reg + 1, LineasArchivo(reg)))
                                         End If
                                         ErrorEnCabeceraxx = True
                                         Continue For
                                     ElseIf Datos(40) = "3" And (Datos(42) = "" Or Datos(43) = "" Or Datos(44) = "") Then
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14683), reg + 1, LineasArchivo(reg)))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14683), reg + 1, LineasArchivo(reg)))
                                         End If
                                         ErrorEnCabeceraxx = True
                                         Continue For
@@ -650,7 +650,7 @@ Partial Public Class ArticleImporter2
                                     (Datos(42) = Datos(44) And Datos(42) <> "") Or
                                     (Datos(43) = Datos(44) And Datos(43) <> "") Then
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14684), reg + 1, LineasArchivo(reg)))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14684), reg + 1, LineasArchivo(reg)))
                                         End If
                                         ErrorEnCabeceraxx = True
                                         Continue For
@@ -664,13 +664,13 @@ Partial Public Class ArticleImporter2
                                         Datos1 = Split(Datos(45), "\")
                                         If Datos1.GetUpperBound(0) < 0 Or Datos(45) = "" Then
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14685), reg + 1, LineasArchivo(reg)))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14685), reg + 1, LineasArchivo(reg)))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
                                         ElseIf ResolveSeparator(Datos(45), "\") Then
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14686), reg + 1, LineasArchivo(reg)))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14686), reg + 1, LineasArchivo(reg)))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
@@ -681,13 +681,13 @@ Partial Public Class ArticleImporter2
                                         Datos1 = Split(Datos(46), "\")
                                         If Datos1.GetUpperBound(0) < 0 Or Datos(46) = "" Then
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14687), reg + 1, LineasArchivo(reg)))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14687), reg + 1, LineasArchivo(reg)))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
                                         ElseIf ResolveSeparator(Datos(46), "\") Then
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14688), reg + 1, LineasArchivo(reg)))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14688), reg + 1, LineasArchivo(reg)))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
@@ -698,13 +698,13 @@ Partial Public Class ArticleImporter2
                                         Datos1 = Split(Datos(47), "\")
                                         If Datos1.GetUpperBound(0) < 0 Or Datos(47) = "" Then
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14689), reg + 1, LineasArchivo(reg)))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14689), reg + 1, LineasArchivo(reg)))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
                                         ElseIf ResolveSeparator(Datos(47), "\") Then
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14690), reg + 1, LineasArchivo(reg)))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14690), reg + 1, LineasArchivo(reg)))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
@@ -718,7 +718,7 @@ Partial Public Class ArticleImporter2
                             ' other than 0.
                             If Datos(16) = "S" AndAlso idDepartamento = Decimal.Zero Then
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14691), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14691), reg + 1, LineasArchivo(reg)))
                                 End If
                                 ErrorEnCabeceraxx = True
                                 Continue For
@@ -747,7 +747,7 @@ Partial Public Class ArticleImporter2
                                     idNuevoIva += 1
                                     If idNuevoIva > 99 Then
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14692), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14692), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                         End If
                                         ErrorEnCabeceraxx = True
                                         Continue For
@@ -763,7 +763,7 @@ Partial Public Class ArticleImporter2
                                             idIvaCompra = idNuevoIva
                                         Else
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14692), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14692), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
@@ -771,7 +771,7 @@ Partial Public Class ArticleImporter2
                                     End If
                                 Else
                                     If qUIER Then
-                                        EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14693), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                        EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14693), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                     End If
                                     ErrorEnCabeceraxx = True
                                     Continue For
@@ -802,7 +802,7 @@ Partial Public Class ArticleImporter2
                                     idOldIva += 1
                                     If idOldIva > 99 Then
                                         If qUIER Then
-                                            EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14694), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                            EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14694), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                         End If
                                         ErrorEnCabeceraxx = True
                                         Continue For
@@ -818,7 +818,7 @@ Partial Public Class ArticleImporter2
                                             idIvaVenta = idOldIva
                                         Else
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14694), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14694), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
@@ -826,7 +826,7 @@ Partial Public Class ArticleImporter2
                                     End If
                                 Else
                                     If qUIER Then
-                                        EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14868), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                        EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14868), reg + 1, LineasArchivo(reg), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                     End If
                                     ErrorEnCabeceraxx = True
                                     Continue For
@@ -850,14 +850,14 @@ Partial Public Class ArticleImporter2
                                             fFamilias.Codigo = idFamilia
                                             lFamilias.AddFamiliasRow(fFamilias)
                                         Else
-                                            If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14696), reg + 1, LineasArchivo(reg)))
+                                            If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14696), reg + 1, LineasArchivo(reg)))
                                             ErrorEnCabeceraxx = True
                                             Continue For
                                         End If
                                     End If
                                 Else
                                     If idFamilia <> 0 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14697), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14697), reg + 1, LineasArchivo(reg)))
                                         ErrorEnCabeceraxx = True
                                         Continue For
                                     End If
@@ -877,7 +877,7 @@ Partial Public Class ArticleImporter2
                                             lSubFamilias.AddSubFamiliasRow(fSubFamilias)
                                         Else
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14698), reg + 1, LineasArchivo(reg)))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14698), reg + 1, LineasArchivo(reg)))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
@@ -885,7 +885,7 @@ Partial Public Class ArticleImporter2
                                     End If
                                 Else
                                     If idSubFamilia <> 0 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14699), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14699), reg + 1, LineasArchivo(reg)))
                                         ErrorEnCabeceraxx = True
                                         Continue For
                                     End If
@@ -908,7 +908,7 @@ Partial Public Class ArticleImporter2
                                             lDepartamentos.AddDepartamentosRow(fDepartamentos)
                                         Else
                                             If qUIER Then
-                                                EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14700), reg + 1, LineasArchivo(reg)))
+                                                EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14700), reg + 1, LineasArchivo(reg)))
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
@@ -916,7 +916,7 @@ Partial Public Class ArticleImporter2
                                     End If
                                 Else
                                     If idDepartamento <> 0 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14701), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14701), reg + 1, LineasArchivo(reg)))
                                         ErrorEnCabeceraxx = True
                                         Continue For
                                     End If
@@ -938,14 +938,14 @@ Partial Public Class ArticleImporter2
                                         fProveedores.Codigo = idProveedor
                                         lProveedores.AddProveedoresRow(fProveedores)
                                     Else
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14702), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14702), reg + 1, LineasArchivo(reg)))
                                         ErrorEnCabeceraxx = True
                                         Continue For
 
                                     End If
                                 Else
                                     If qUIER Then
-                                        EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14703), reg + 1, LineasArchivo(reg)))
+                                        EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14703), reg + 1, LineasArchivo(reg)))
                                     End If
                                     ErrorEnCabeceraxx = True
                                     Continue For
@@ -956,7 +956,7 @@ Partial Public Class ArticleImporter2
                             ' The Temporada code is checked only for variant articles; a plain
                             ' article may carry any value in column 38.
                             If EsArticuloTyC AndAlso lTemporadas.FindByCodigo(idArticuloTyC) Is Nothing Then
-                                If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14704), reg + 1, LineasArchivo(reg)))
+                                If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14704), reg + 1, LineasArchivo(reg)))
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             End If
@@ -1076,7 +1076,7 @@ Partial Public Class ArticleImporter2
                                 AuxTextoError = fGrabar.ListaErroresValidacion()
                                 If AuxTextoError.Length > 0 Then
                                     If qUIER Then
-                                        EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14705), reg + 1, Datos(1), AuxTextoError, LineasArchivo(reg)))
+                                        EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14705), reg + 1, Datos(1), AuxTextoError, LineasArchivo(reg)))
                                         ErrorEnCabeceraxx = True
                                         Continue For
                                     End If
@@ -1121,7 +1121,7 @@ Partial Public Class ArticleImporter2
                                             ' dimension.
                                             If fIdArticulos_TyC_Definicion IsNot Nothing Then
                                                 If qUIER Then
-                                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14706), reg + 1, Datos(1), Datos1(i), LineasArchivo(reg)))
+                                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14706), reg + 1, Datos(1), Datos1(i), LineasArchivo(reg)))
                                                     ErrorEnCabeceraxx = True
                                                 End If
                                             Else
@@ -1162,7 +1162,7 @@ Partial Public Class ArticleImporter2
                                             Next
                                             If fIdArticulos_TyC_Definicion IsNot Nothing Then
                                                 If qUIER Then
-                                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14707), reg + 1, Datos(1), Datos1(i), LineasArchivo(reg)))
+                                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14707), reg + 1, Datos(1), Datos1(i), LineasArchivo(reg)))
                                                     ErrorEnCabeceraxx = True
                                                 End If
                                             Else
@@ -1204,7 +1204,7 @@ Partial Public Class ArticleImporter2
                                             Next
                                             If fIdArticulos_TyC_Definicion IsNot Nothing Then
                                                 If qUIER Then
-                                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14708), reg + 1, Datos(1), Datos1(i), LineasArchivo(reg)))
+                                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14708), reg + 1, Datos(1), Datos1(i), LineasArchivo(reg)))
                                                     ErrorEnCabeceraxx = True
                                                 End If
                                             Else
@@ -1234,13 +1234,13 @@ Partial Public Class ArticleImporter2
                                 ' logged and skipped, so its stored variants stay as they are.
                                 If AppConfig.ImportOptions.AllowTyCOverwrite Then
                                     If Articulo Then 'SI es nuevo articulo no pueden crearse la próximas líneas porque no los ha creado.
-                                        If qUIER Then EventLogger.AddLogLine(String.Format("EN LA LÍNEA {0} DEL FICHERO, EL ARTÍCULO YA EXISTE. NO PUEDEN CREARSE NI MODIFICARSE LÍNEAS >>> {1}", reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format("EN LA LÍNEA {0} DEL FICHERO, EL ARTÍCULO YA EXISTE. NO PUEDEN CREARSE NI MODIFICARSE LÍNEAS >>> {1}", reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                 End If
                                 ' An L line needs at least 16 fields, indices 0 to 15.
                                 If Datos.GetUpperBound(0) < 15 Then
-                                    If qUIER Then EventLogger.AddLogLine(String.Format("LA FILA {0} DEL ARCHIVO DE ARTÍCULOS DE TALLA Y COLOR TIENE UN NÚMERO DE CAMPOS INCORRECTO >>> {1}", reg + 1, LineasArchivo(reg)))
+                                    If qUIER Then EventLogger.WriteRapportLine(String.Format("LA FILA {0} DEL ARCHIVO DE ARTÍCULOS DE TALLA Y COLOR TIENE UN NÚMERO DE CAMPOS INCORRECTO >>> {1}", reg + 1, LineasArchivo(reg)))
                                     Continue For
                                 End If
                                 Dim Def1, Def2, Def3 As Decimal
@@ -1258,7 +1258,7 @@ Partial Public Class ArticleImporter2
                                 ' Unused dimensions stay 0.
                                 If NumDefTyC >= 1 Then
                                     If Datos(1).Length < 1 Or Datos(1).Length > 10 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14709), reg + 1, Datos(1), LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14709), reg + 1, Datos(1), LineasArchivo(reg)))
                                         Continue For
                                     Else
                                         filtro = "NumD = 1 AND Descripcion = '" & Datos(1).Replace("'", "''") & "'"
@@ -1269,14 +1269,14 @@ Partial Public Class ArticleImporter2
                                         If fIdArticulos_TyC_Definicion IsNot Nothing Then
                                             Def1 = fIdArticulos_TyC_Definicion.IdLinea : Def2 = Decimal.Zero : Def3 = Decimal.Zero
                                         Else
-                                            If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14710), reg + 1, Datos(1), LineasArchivo(reg)))
+                                            If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14710), reg + 1, Datos(1), LineasArchivo(reg)))
                                             Continue For
                                         End If
                                     End If
                                 End If
                                 If NumDefTyC >= 2 Then
                                     If Datos(2).Length < 1 Or Datos(2).Length > 10 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14711), reg + 1, Datos(2), LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14711), reg + 1, Datos(2), LineasArchivo(reg)))
                                         Continue For
                                     Else
                                         filtro = "NumD = 2 AND Descripcion = '" & Datos(2).Replace("'", "''") & "'"
@@ -1287,14 +1287,14 @@ Partial Public Class ArticleImporter2
                                         If fIdArticulos_TyC_Definicion IsNot Nothing Then
                                             Def2 = fIdArticulos_TyC_Definicion.IdLinea : Def3 = Decimal.Zero
                                         Else
-                                            If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14712), reg + 1, Datos(2), LineasArchivo(reg)))
+                                            If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14712), reg + 1, Datos(2), LineasArchivo(reg)))
                                             Continue For
                                         End If
                                     End If
                                 End If
                                 If NumDefTyC = 3 Then
                                     If Datos(3).Length < 1 Or Datos(3).Length > 10 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14713), reg + 1, Datos(3), LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14713), reg + 1, Datos(3), LineasArchivo(reg)))
                                         Continue For
                                     Else
                                         filtro = "NumD = 3 AND Descripcion = '" & Datos(3).Replace("'", "''") & "'"
@@ -1305,7 +1305,7 @@ Partial Public Class ArticleImporter2
                                         If fIdArticulos_TyC_Definicion IsNot Nothing Then
                                             Def3 = fIdArticulos_TyC_Definicion.IdLinea
                                         Else
-                                            If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14714), reg + 1, Datos(3), LineasArchivo(reg)))
+                                            If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14714), reg + 1, Datos(3), LineasArchivo(reg)))
                                             Continue For
                                         End If
                                     End If
@@ -1314,7 +1314,7 @@ Partial Public Class ArticleImporter2
                                 ' Column 15 is the variant's alternative code, 30 characters at
                                 ' most. A longer code refuses the line rather than being cut.
                                 If Datos(15).Length > 30 Then
-                                    If qUIER Then EventLogger.AddLogLine(String.Format("EN LA FILA {0} DEL ARCHIVO DE ARTÍCULOS DE TALLA Y COLOR, EL CAMPO DEL CÓDIGO ALTERNATIVO '{1}' TIENE UNA LONGITUD INCORRECTA >>> {2}", reg + 1, Datos(15), LineasArchivo(reg)))
+                                    If qUIER Then EventLogger.WriteRapportLine(String.Format("EN LA FILA {0} DEL ARCHIVO DE ARTÍCULOS DE TALLA Y COLOR, EL CAMPO DEL CÓDIGO ALTERNATIVO '{1}' TIENE UNA LONGITUD INCORRECTA >>> {2}", reg + 1, Datos(15), LineasArchivo(reg)))
                                     Continue For
                                 Else
 
@@ -1327,60 +1327,60 @@ Partial Public Class ArticleImporter2
                                     ' its other variants are kept, because ErrorEnCabeceraxx is
                                     ' left untouched.
                                     If Not zDecimales.TryParseRenverel(Datos(4), PVP1L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14643), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14643), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(5), PVP2L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14644), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14644), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(6), PVP3L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14645), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14645), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(7), PVP4L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14646), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14646), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(8), PVP5L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14647), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14647), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     Else
                                         PVP1L = FPrecio(PVP1L) : PVP2L = FPrecio(PVP2L) : PVP3L = FPrecio(PVP3L) : PVP4L = FPrecio(PVP4L) : PVP5L = FPrecio(PVP5L)
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(9), PReb1L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14715), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14715), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(11), PReb2L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14716), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14716), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(13), PReb3L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14717), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14717), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     Else
                                         PReb1L = FPrecio(PReb1L) : PReb2L = FPrecio(PReb2L) : PReb3L = FPrecio(PReb3L)
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(10), DtoReb1L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14718), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14718), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(12), DtoReb2L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14719), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14719), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     End If
                                     If Not zDecimales.TryParseRenverel(Datos(14), DtoReb3L) Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14720), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14720), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     ElseIf DtoReb1L < Decimal.Zero Or DtoReb1L >= 100 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14721), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14721), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     ElseIf DtoReb2L < Decimal.Zero Or DtoReb2L >= 100 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14722), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14722), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     ElseIf DtoReb3L < Decimal.Zero Or DtoReb3L >= 100 Then
-                                        If qUIER Then EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14723), reg + 1, LineasArchivo(reg)))
+                                        If qUIER Then EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14723), reg + 1, LineasArchivo(reg)))
                                         Continue For
                                     Else
                                         DtoReb1L = FPorcentaje(DtoReb1L) : DtoReb2L = FPorcentaje(DtoReb2L) : DtoReb3L = FPorcentaje(DtoReb3L)
@@ -1426,7 +1426,7 @@ Partial Public Class ArticleImporter2
 
                             Else
                                 If qUIER Then
-                                    EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14724), reg + 1, LineasArchivo(reg)))
+                                    EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14724), reg + 1, LineasArchivo(reg)))
                                 End If
                                 Continue For
                             End If
@@ -1440,7 +1440,7 @@ Partial Public Class ArticleImporter2
                             If AuxTextoError = "" Then
                                 If Not fGrabar.Grabar(False, True, True, True) Then
                                     If qUIER Then
-                                        EventLogger.AddLogLine(String.Format(Traducs.Traducs.Traduc(14725), reg + 1, idArticulo, LineasArchivo(reg), fGrabar.ListaErroresValidacion))
+                                        EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14725), reg + 1, idArticulo, LineasArchivo(reg), fGrabar.ListaErroresValidacion))
                                     End If
                                 End If
                             End If

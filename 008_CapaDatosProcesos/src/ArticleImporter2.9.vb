@@ -65,7 +65,7 @@ Partial Public Class ArticleImporter2
             p = CapaUtil.zClsAplicacion.FileSystemVB6.ReadAllTextVB6(i, 1252)
         Catch ex As Exception
             If d Then
-                EventLogger.WriteEntry(String.Format(Traduc(14775), i))
+                EventLogger.WriteRapportLine(String.Format(Traduc(14775), i))
             End If
             Exit Sub
         End Try
@@ -79,7 +79,7 @@ Partial Public Class ArticleImporter2
         mensaje = ValidateHeader(p)
         If mensaje <> "" Then
             If d Then
-                EventLogger.WriteEntry(String.Format(mensaje))
+                EventLogger.WriteRapportLine(String.Format(mensaje))
             End If
             Exit Sub
         End If
@@ -87,7 +87,7 @@ Partial Public Class ArticleImporter2
         mensaje = ValidateContent(p, l)
         If mensaje <> "" Then
             If d Then
-                EventLogger.WriteEntry(String.Format(mensaje))
+                EventLogger.WriteRapportLine(String.Format(mensaje))
             End If
             Exit Sub
         End If
@@ -138,7 +138,7 @@ Partial Public Class ArticleImporter2
 
                 If v.GetUpperBound(0) < 4 Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(14776), x + 1, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(14776), x + 1, t(x)))
                     End If
                     Continue For
                 End If
@@ -146,13 +146,13 @@ Partial Public Class ArticleImporter2
                 ' Warehouse codes take 1 to 6 digits and article codes 1 to 13 digits.
                 If v(1).Length < 1 OrElse v(1).Length > 6 Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(14777), x + 1, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(14777), x + 1, t(x)))
                     End If
                     Continue For
                 End If
                 If Not zRutinas.IsNumericoPuro(v(1)) Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(14778), x + 1, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(14778), x + 1, t(x)))
                     End If
                     Continue For
                 End If
@@ -178,14 +178,14 @@ Partial Public Class ArticleImporter2
                             it.AddAlmacenesRow(itRow)
                         Else
                             If d Then
-                                EventLogger.WriteEntry(String.Format(Traduc(14780), x + 1, t(x)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(14780), x + 1, t(x)))
                             End If
                             Continue For
 
                         End If
                     Else
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14781), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14781), x + 1, t(x)))
                         End If
                         Continue For
                     End If
@@ -193,14 +193,14 @@ Partial Public Class ArticleImporter2
 
                 If v(2).Length < 1 OrElse v(2).Length > 13 Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(14782), x + 1, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(14782), x + 1, t(x)))
                     End If
                     Continue For
                 End If
 
                 If Not zRutinas.IsNumericoPuro(v(2)) Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(14783), x + 1, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(14783), x + 1, t(x)))
                     End If
                     Continue For
                 End If
@@ -209,7 +209,7 @@ Partial Public Class ArticleImporter2
 
                 If Not tump.Leer(codart) Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(14784), x + 1, t(x), codart))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(14784), x + 1, t(x), codart))
                     End If
                     Continue For
                 End If
@@ -217,7 +217,7 @@ Partial Public Class ArticleImporter2
                 Dim cantidad As Decimal
                 If Not zDecimales.TryParseRenverel(v(3), cantidad) Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(14785), x + 1, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(14785), x + 1, t(x)))
                     End If
                     Continue For
                 End If
@@ -227,7 +227,7 @@ Partial Public Class ArticleImporter2
                 Dim precio_unitario As Decimal
                 If Not zDecimales.TryParseRenverel(v(4), precio_unitario) Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(14786), x + 1, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(14786), x + 1, t(x)))
                     End If
                     Continue For
                 End If
@@ -249,7 +249,7 @@ Partial Public Class ArticleImporter2
                 ' the trimmed line "S" matches, so "S;" with a separator does not.
                 If x < t.GetUpperBound(0) AndAlso t(x + 1).Trim = "S" AndAlso tump.ArticleRow.Articulo_TyC Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(15473), x + 1, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(15473), x + 1, t(x)))
                     End If
                     Continue For
                 End If
@@ -295,7 +295,7 @@ Partial Public Class ArticleImporter2
                     ' An L line needs at least six fields.
                     If v.GetUpperBound(0) < 5 Then
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14776), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14776), x + 1, t(x)))
                         End If
                         Continue For
                     End If
@@ -309,7 +309,7 @@ Partial Public Class ArticleImporter2
                     If activoTyc >= 1 AndAlso v(1) <> "" Then
                         If v(1).Length > 10 Then
                             If d Then
-                                EventLogger.WriteEntry(String.Format(Traduc(14787), x + 1, t(x)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(14787), x + 1, t(x)))
                             End If
                             Continue For
                         End If
@@ -321,14 +321,14 @@ Partial Public Class ArticleImporter2
                         Next
                         If ittRow Is Nothing Then
                             If d Then
-                                EventLogger.WriteEntry(String.Format(Traduc(14788), x + 1, t(x), v(1)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(14788), x + 1, t(x), v(1)))
                             End If
                             Continue For
                         End If
                         tyc1 = ittRow.IdLinea
                     ElseIf activoTyc >= 1 AndAlso v(5) = "" Then
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14789), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14789), x + 1, t(x)))
                         End If
                         Continue For
                     End If
@@ -336,7 +336,7 @@ Partial Public Class ArticleImporter2
                     If activoTyc >= 2 AndAlso v(2) <> "" Then
                         If v(2).Length > 10 Then
                             If d Then
-                                EventLogger.WriteEntry(String.Format(Traduc(14790), x + 1, t(x)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(14790), x + 1, t(x)))
                             End If
                             Continue For
                         End If
@@ -349,14 +349,14 @@ Partial Public Class ArticleImporter2
 
                         If ittRow Is Nothing Then
                             If d Then
-                                EventLogger.WriteEntry(String.Format(Traduc(14791), x + 1, t(x), v(2)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(14791), x + 1, t(x), v(2)))
                             End If
                             Continue For
                         End If
                         tyc2 = ittRow.IdLinea
                     ElseIf activoTyc >= 2 AndAlso v(5) = "" Then
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14792), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14792), x + 1, t(x)))
                         End If
                         Continue For
                     End If
@@ -364,7 +364,7 @@ Partial Public Class ArticleImporter2
                     If activoTyc = 3 AndAlso v(3) <> "" Then
                         If v(3).Length > 10 Then
                             If d Then
-                                EventLogger.WriteEntry(String.Format(Traduc(14793), x + 1, t(x)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(14793), x + 1, t(x)))
                             End If
                             Continue For
                         End If
@@ -377,14 +377,14 @@ Partial Public Class ArticleImporter2
 
                         If ittRow Is Nothing Then
                             If d Then
-                                EventLogger.WriteEntry(String.Format(Traduc(14794), x + 1, t(x), v(3)))
+                                EventLogger.WriteRapportLine(String.Format(Traduc(14794), x + 1, t(x), v(3)))
                             End If
                             Continue For
                         End If
                         tyc3 = ittRow.IdLinea
                     ElseIf activoTyc = 3 AndAlso v(5) = "" Then
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14795), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14795), x + 1, t(x)))
                         End If
                         Continue For
                     End If
@@ -392,7 +392,7 @@ Partial Public Class ArticleImporter2
                     ' Lots are limited to 30 characters.
                     If v(5) <> "" AndAlso v(5).Length > 30 Then
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14796), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14796), x + 1, t(x)))
                         End If
                         Continue For
                     End If
@@ -400,7 +400,7 @@ Partial Public Class ArticleImporter2
                     ' A size/colour description and a lot are mutually exclusive on one L line.
                     If ((v(1) <> "" Or v(2) <> "" Or v(3) <> "") And v(5) <> "") Then
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14797), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14797), x + 1, t(x)))
                         End If
                         Continue For
                     End If
@@ -408,7 +408,7 @@ Partial Public Class ArticleImporter2
                     Dim cantidad2 As Decimal
                     If Not zDecimales.TryParseRenverel(v(4), cantidad2) Then
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14785), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14785), x + 1, t(x)))
                         End If
                         Continue For
                     End If
@@ -422,7 +422,7 @@ Partial Public Class ArticleImporter2
                         If idL > 0 Then
                             If idL <> codart Then
                                 If d Then
-                                    EventLogger.WriteEntry(String.Format(Traduc(14798), x + 1, t(x)))
+                                    EventLogger.WriteRapportLine(String.Format(Traduc(14798), x + 1, t(x)))
                                 End If
                                 Continue For
                             End If
@@ -477,7 +477,7 @@ Partial Public Class ArticleImporter2
                         End If
 
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14799), x + 1, t(x)))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14799), x + 1, t(x)))
                         End If
                     End If
 
@@ -486,7 +486,7 @@ Partial Public Class ArticleImporter2
                     ' line.
                     If Not tac.Grabar(False, True, True, True) Then
                         If d Then
-                            EventLogger.WriteEntry(String.Format(Traduc(14800), x + 1, codart, t(x), tac.ListaErroresValidacion()))
+                            EventLogger.WriteRapportLine(String.Format(Traduc(14800), x + 1, codart, t(x), tac.ListaErroresValidacion()))
                         End If
                     End If
                 End If
@@ -557,7 +557,7 @@ Partial Public Class ArticleImporter2
             p = My.Computer.FileSystem.ReadAllText(k)
         Catch ex As Exception
             If d Then
-                EventLogger.WriteEntry(String.Format(Traduc(20247), k))
+                EventLogger.WriteRapportLine(String.Format(Traduc(20247), k))
             End If
             Exit Sub
         End Try
@@ -577,14 +577,14 @@ Partial Public Class ArticleImporter2
 
             If v.GetUpperBound(0) < 4 Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20248), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20248), x + 1, t(x)))
                 End If
                 Continue For
             End If
 
             If Not zDecimales.TryParseRenverel(v(0), cod) Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20249), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20249), x + 1, t(x)))
                 End If
                 Continue For
             End If
@@ -592,7 +592,7 @@ Partial Public Class ArticleImporter2
             ' Rejects codes with decimals, such as 12.5.
             If cod <> Int(cod) Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20250), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20250), x + 1, t(x)))
                 End If
                 Continue For
             End If
@@ -601,42 +601,42 @@ Partial Public Class ArticleImporter2
             ' 6 for warehouses.
             If cod < 1 Or cod > 9999999999999D Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20251), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20251), x + 1, t(x)))
                 End If
                 Continue For
             End If
 
             If Not zDecimales.TryParseRenverel(v(1), cod_almacen) Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20252), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20252), x + 1, t(x)))
                 End If
                 Continue For
             End If
 
             If cod_almacen <> Int(cod_almacen) Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20253), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20253), x + 1, t(x)))
                 End If
                 Continue For
             End If
 
             If cod_almacen < 1 Or cod_almacen > 999999 Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20254), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20254), x + 1, t(x)))
                 End If
                 Continue For
             End If
 
             If Not zDecimales.TryParseRenverel(v(3), def_min) Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20255), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20255), x + 1, t(x)))
                 End If
                 Continue For
             End If
 
             If def_min < 0 Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20256), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20256), x + 1, t(x)))
                 End If
                 Continue For
             End If
@@ -646,14 +646,14 @@ Partial Public Class ArticleImporter2
 
             If Not zDecimales.TryParseRenverel(v(4), def_max) Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20257), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20257), x + 1, t(x)))
                 End If
                 Continue For
             End If
 
             If def_max < 0 Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20258), x + 1, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20258), x + 1, t(x)))
                 End If
                 Continue For
             End If
@@ -664,7 +664,7 @@ Partial Public Class ArticleImporter2
             almacenRow = it.FindByCodigo(cod_almacen)
             If almacenRow Is Nothing Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20259), x + 1, cod_almacen, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20259), x + 1, cod_almacen, t(x)))
                 End If
                 Continue For
             End If
@@ -673,7 +673,7 @@ Partial Public Class ArticleImporter2
             articuloRow = ar.FindByCodigo(cod)
             If articuloRow Is Nothing Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20260), x + 1, cod, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20260), x + 1, cod, t(x)))
                 End If
                 Continue For
             End If
@@ -681,7 +681,7 @@ Partial Public Class ArticleImporter2
             ' Minimum and maximum levels are kept only for inventory articles.
             If articuloRow.Es_Inventariable = False Then
                 If d Then
-                    EventLogger.WriteEntry(String.Format(Traduc(20261), x + 1, cod, t(x)))
+                    EventLogger.WriteRapportLine(String.Format(Traduc(20261), x + 1, cod, t(x)))
                 End If
                 Continue For
             End If
@@ -706,7 +706,7 @@ Partial Public Class ArticleImporter2
                     dr.Stock_Maximo = def_max
                 Else
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(20443), x + 1, cod, cod_almacen, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(20443), x + 1, cod, cod_almacen, t(x)))
                         Continue For
                     End If
                 End If
@@ -728,7 +728,7 @@ Partial Public Class ArticleImporter2
 
                 If linea_max > 99999 Then
                     If d Then
-                        EventLogger.WriteEntry(String.Format(Traduc(20262), x + 1, cod, cod_almacen, t(x)))
+                        EventLogger.WriteRapportLine(String.Format(Traduc(20262), x + 1, cod, cod_almacen, t(x)))
                     End If
                     Continue For
                 End If

@@ -134,7 +134,7 @@ Partial Public Class ArticleImporter2
                 ' is enabled and ends the whole import.
                 texto = zClsAplicacion.FileSystemVB6.ReadAllTextVB6(ficheroArticulos, 1252)
             Catch ex As Exception
-                If rapport Then EventLogger.WriteLine(String.Format(Traduc(7557), ficheroArticulos))
+                If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7557), ficheroArticulos))
                 Exit Sub
             End Try
 
@@ -157,23 +157,23 @@ Partial Public Class ArticleImporter2
                         If campos.GetUpperBound(0) < 6 Then
                             ' Report entries give a 1-based line number and the original,
                             ' untrimmed line text.
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7560), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7560), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(0).Length < 1 OrElse campos(0).Length > 13 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7562), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7562), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If Not IsNumericoPuro(campos(0)) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7565), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7565), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         Dim codigoNum As Decimal
                         If Not zDecimales.TryParseRenverel(campos(0), codigoNum) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(20086), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(20086), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
@@ -181,7 +181,7 @@ Partial Public Class ArticleImporter2
                         ' check rejects 0 and keeps codes within 13 digits, from 1 to
                         ' 9999999999999.
                         If codigoNum < 1 Or codigoNum > 9999999999999D Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(20087), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(20087), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
@@ -189,35 +189,35 @@ Partial Public Class ArticleImporter2
                         ' line is still imported.
                         If campos(1).Length > 40 Then
                             campos(1) = campos(1).Substring(0, 40)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7568), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7568), numLinea + 1, lineas(numLinea)))
                         End If
 
 
                         If Not zDecimales.TryParseRenverel(campos(2), upc) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7570), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7570), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         upc = zDecimales.FPrecioAlmacen(upc)
 
                         If Not zDecimales.TryParseRenverel(campos(3), codDepartamento) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7572), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7572), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         ' Only whole numbers pass; 3.5 is rejected, while 3.0 passes as 3.
                         If codDepartamento <> Int(codDepartamento) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7575), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7575), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         ' The short layout requires a department from 1 to 999, and a missing one
                         ' is created or rejected. Unlike the full layout, 0 is refused here.
                         If codDepartamento < 1 Or codDepartamento > 999 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7578), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7578), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp1 As Decimal
                         If Not zDecimales.TryParseRenverel(campos(4), pvp1) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7579), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7579), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
@@ -225,24 +225,24 @@ Partial Public Class ArticleImporter2
 
                         Dim porcIvaVenta As Decimal
                         If Not zDecimales.TryParseRenverel(campos(5), porcIvaVenta) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7581), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7581), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
 
                         If porcIvaVenta < 0 Or porcIvaVenta > 100 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7583), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7583), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
 
                         ' The rate is rounded to two decimals before matching, because the lookup
                         ' below compares for exact equality with stored rates. For example, 21.005
                         ' becomes 21.01, and 7.1 matches a stored 7.10.
-                        porcIvaVenta = zDecimales.RoundBdp(porcIvaVenta, 2, MidpointRounding.AwayFromZero)
+                        porcIvaVenta = zDecimales.RoundRenverel(porcIvaVenta, 2, MidpointRounding.AwayFromZero)
                         ' In the short layout field 6 is the overwrite flag. The comparison is
                         ' exact and case-sensitive, and fields are not trimmed, so only a bare
                         ' uppercase S or N passes; " S" or "s" is rejected.
                         If campos(6) <> "S" And campos(6) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7585), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7585), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         encontrado = False
@@ -264,7 +264,7 @@ Partial Public Class ArticleImporter2
                                 ultimoIva += 1
                                 ' VAT codes are limited to 1 to 99.
                                 If ultimoIva > 99 Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7588), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7588), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                     Continue For
                                 End If
 
@@ -281,12 +281,12 @@ Partial Public Class ArticleImporter2
                                     tablaIva.AddIvaRow(ivaRow)
                                     codIvaVenta = ultimoIva
                                 Else
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7588), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7588), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                     Continue For
                                 End If
 
                             Else
-                                If rapport Then EventLogger.WriteLine(String.Format(Traduc(7590), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7590), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 Continue For
                             End If
                         End If
@@ -308,12 +308,12 @@ Partial Public Class ArticleImporter2
                                     departamentoRow.Codigo = codDepartamento
                                     tablaDepartamentos.AddDepartamentosRow(departamentoRow)
                                 Else
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7596), numLinea + 1, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7596), numLinea + 1, lineas(numLinea)))
                                     Continue For
                                 End If
 
                             Else
-                                If rapport Then EventLogger.WriteLine(String.Format(Traduc(7597), numLinea + 1, lineas(numLinea)))
+                                If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7597), numLinea + 1, lineas(numLinea)))
                                 Continue For
                             End If
                         End If
@@ -395,7 +395,7 @@ Partial Public Class ArticleImporter2
                                     ' treat the article as existing.
                                     articulos.AddArticulosRow(articuloRow)
                                 Else
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
                                 End If
                             Else
                                 ' Fields not assigned on this path keep their stored values, for
@@ -450,7 +450,7 @@ Partial Public Class ArticleImporter2
                                 ' not saved.
                                 If articulo.Cabecera.Articulo_TyC OrElse articulo.Cabecera.Articulo_Con_Num_Serie OrElse articulo.Cabecera.Articulo_Trazabilidad Then errores &= String.Format(Traduc(7599), numLinea + 1, campos(0))
                                 If errores.Length > 0 Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
                                 End If
 
                             End If
@@ -462,84 +462,84 @@ Partial Public Class ArticleImporter2
                                 CType(articulo.Lin(3).Rows(0), Articulos_CoeficientesRow).UPC = upc
 
                                 If Not articulo.Grabar(False, True, True, True) Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7600), numLinea + 1, campos(0), lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7600), numLinea + 1, campos(0), lineas(numLinea)))
                                 End If
 
                             End If
                         Else
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7601), numLinea + 1, campos(0), lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7601), numLinea + 1, campos(0), lineas(numLinea)))
                         End If
                     Else
                         ' An upper bound below 36 means fewer than 37 fields.
                         If campos.GetUpperBound(0) < 36 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7560), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7560), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
 
                         If campos(0).Length < 1 OrElse campos(0).Length > 13 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7562), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7562), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If Not IsNumericoPuro(campos(0)) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7565), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7565), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         Dim codigoNum As Decimal
                         If Not zDecimales.TryParseRenverel(campos(0), codigoNum) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(20086), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(20086), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If codigoNum < 1 Or codigoNum > 9999999999999D Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(20087), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(20087), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(1).Length > 40 Then
                             campos(1) = campos(1).Substring(0, 40)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7568), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7568), numLinea + 1, lineas(numLinea)))
                         End If
 
                         Dim codFamilia As Decimal
                         If Not zDecimales.TryParseRenverel(campos(2), codFamilia) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7602), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7602), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If codFamilia <> Int(codFamilia) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7603), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7603), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         ' 0 means no family. It is never created and is accepted even when no
                         ' family 0 exists.
                         If codFamilia < 0 Or codFamilia > 999 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7615), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7615), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         Dim codSubfamilia As Decimal
                         If Not zDecimales.TryParseRenverel(campos(3), codSubfamilia) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7616), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7616), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If codSubfamilia <> Int(codSubfamilia) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7618), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7618), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         ' Same rule as the family: 0 means none.
                         If codSubfamilia < 0 Or codSubfamilia > 999 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7619), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7619), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If Not zDecimales.TryParseRenverel(campos(4), upc) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7570), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7570), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         upc = zDecimales.FUdsAlmacen(upc)
@@ -547,63 +547,63 @@ Partial Public Class ArticleImporter2
 
                         Dim porcIvaCompra As Decimal
                         If Not zDecimales.TryParseRenverel(campos(5), porcIvaCompra) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7620), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7620), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
 
                         If porcIvaCompra < 0 Or porcIvaCompra > 100 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7621), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7621), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
 
-                        porcIvaCompra = zDecimales.RoundBdp(porcIvaCompra, 2, MidpointRounding.AwayFromZero)
+                        porcIvaCompra = zDecimales.RoundRenverel(porcIvaCompra, 2, MidpointRounding.AwayFromZero)
 
                         If campos(6) <> "S" And campos(6) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7622), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7622), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
 
                         If Not zDecimales.TryParseRenverel(campos(8), codDepartamento) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7572), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7572), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If codDepartamento <> Int(codDepartamento) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7575), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7575), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         ' In the full layout 0 is allowed and means no department. The lookup
                         ' below never creates 0 and accepts it even when there is no department 0.
                         If codDepartamento < 0 Or codDepartamento > 999 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7578), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7578), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
 
                         Dim pvp1 As Decimal
                         If Not zDecimales.TryParseRenverel(campos(9), pvp1) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7579), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7579), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp2 As Decimal
                         If Not zDecimales.TryParseRenverel(campos(10), pvp2) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7623), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7623), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp3 As Decimal
                         If Not zDecimales.TryParseRenverel(campos(11), pvp3) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7624), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7624), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp4 As Decimal
                         If Not zDecimales.TryParseRenverel(campos(12), pvp4) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7625), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7625), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         Dim pvp5 As Decimal
                         If Not zDecimales.TryParseRenverel(campos(13), pvp5) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7626), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7626), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
@@ -615,28 +615,28 @@ Partial Public Class ArticleImporter2
 
                         Dim porcIvaVenta As Decimal
                         If Not zDecimales.TryParseRenverel(campos(14), porcIvaVenta) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7581), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7581), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
 
                         If porcIvaVenta < 0 Or porcIvaVenta > 100 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7583), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7583), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                             Continue For
                         End If
 
-                        porcIvaVenta = zDecimales.RoundBdp(porcIvaVenta, 2, MidpointRounding.AwayFromZero)
+                        porcIvaVenta = zDecimales.RoundRenverel(porcIvaVenta, 2, MidpointRounding.AwayFromZero)
 
 
                         If campos(15) <> "S" And campos(15) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7627), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7627), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         If campos(16) <> "S" And campos(16) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7628), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7628), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         If campos(17) <> "S" And campos(17) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7630), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7630), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
@@ -644,120 +644,120 @@ Partial Public Class ArticleImporter2
                         ' reported, and the line carries on.
                         If campos(18).Length > 10 Then
                             campos(18) = campos(18).Substring(0, 10)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7632), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7632), numLinea + 1, lineas(numLinea)))
                         End If
 
                         If campos(19).Length > 40 Then
                             campos(19) = campos(19).Substring(0, 40)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7633), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7633), numLinea + 1, lineas(numLinea)))
                         End If
 
                         If campos(20).Length > 40 Then
                             campos(20) = campos(20).Substring(0, 40)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7634), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7634), numLinea + 1, lineas(numLinea)))
                         End If
 
                         If campos(21).Length > 7 Then
                             campos(21) = campos(21).Substring(0, 7)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7635), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7635), numLinea + 1, lineas(numLinea)))
                         End If
 
                         If campos(22).Length > 7 Then
                             campos(22) = campos(22).Substring(0, 7)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7636), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7636), numLinea + 1, lineas(numLinea)))
                         End If
 
                         If campos(23).Length > 7 Then
                             campos(23) = campos(23).Substring(0, 7)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7638), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7638), numLinea + 1, lineas(numLinea)))
                         End If
 
                         Dim proporcion As Decimal
                         If Not zDecimales.TryParseRenverel(campos(24), proporcion) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7640), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7640), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         ' Rounds to five decimals, for example 0.333333 becomes 0.33333.
-                        proporcion = zDecimales.RoundBdp(proporcion, 5, MidpointRounding.AwayFromZero)
+                        proporcion = zDecimales.RoundRenverel(proporcion, 5, MidpointRounding.AwayFromZero)
 
                         If campos(25).Length > 40 Then
                             campos(25) = campos(25).Substring(0, 40)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7641), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7641), numLinea + 1, lineas(numLinea)))
                         End If
 
                         Dim codProveedor As Decimal
                         If Not zDecimales.TryParseRenverel(campos(26), codProveedor) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7642), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7642), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If codProveedor <> Int(codProveedor) Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7644), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7644), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         ' Supplier codes must be whole numbers from 0 to 999999999.
                         If codProveedor < 0 Or codProveedor > 999999999 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7645), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7645), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(27) <> "S" And campos(27) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7646), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7646), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(28) <> "S" And campos(28) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7647), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7647), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(29) <> "S" And campos(29) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7648), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7648), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(30) <> "S" And campos(30) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7649), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7649), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(31) <> "S" And campos(31) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7650), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7650), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(32) <> "S" And campos(32) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7651), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7651), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         If campos(33).Length > 30 Then
                             campos(33) = campos(33).Substring(0, 30)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7652), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7652), numLinea + 1, lineas(numLinea)))
                         End If
 
 
                         If campos(34).Length > 30 Then
                             campos(34) = campos(34).Substring(0, 30)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7653), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7653), numLinea + 1, lineas(numLinea)))
                         End If
 
 
                         If campos(35).Length > 30 Then
                             campos(35) = campos(35).Substring(0, 30)
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7654), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7654), numLinea + 1, lineas(numLinea)))
                         End If
 
                         If campos(36) <> "S" And campos(36) <> "N" Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7585), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7585), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
 
                         ' A sellable article (field 16 = S) must have a department. Department 0
                         ' is accepted only for articles that are not sold.
                         If campos(16) = "S" AndAlso codDepartamento = 0 Then
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7655), numLinea + 1, lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7655), numLinea + 1, lineas(numLinea)))
                             Continue For
                         End If
                         encontrado = False
@@ -774,7 +774,7 @@ Partial Public Class ArticleImporter2
                             If crearIvaCompra Then
                                 ultimoIvaCompra += 1
                                 If ultimoIvaCompra > 99 Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7656), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7656), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                     Continue For
                                 End If
 
@@ -789,12 +789,12 @@ Partial Public Class ArticleImporter2
                                     tablaIva.AddIvaRow(ivaRow)
                                     codIvaCompra = ultimoIvaCompra
                                 Else
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7656), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7656), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                     Continue For
                                 End If
 
                             Else
-                                If rapport Then EventLogger.WriteLine(String.Format(Traduc(7657), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7657), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 Continue For
                             End If
                         End If
@@ -816,7 +816,7 @@ Partial Public Class ArticleImporter2
                             If crearIvaVenta Then
                                 ultimoIvaVenta += 1
                                 If ultimoIvaVenta > 99 Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7658), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7658), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                     Continue For
                                 End If
 
@@ -831,12 +831,12 @@ Partial Public Class ArticleImporter2
                                     tablaIva.AddIvaRow(ivaRow)
                                     codIvaVenta = ultimoIvaVenta
                                 Else
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7658), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7658), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                     Continue For
                                 End If
 
                             Else
-                                If rapport Then EventLogger.WriteLine(String.Format(Traduc(7590), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
+                                If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7590), numLinea + 1, lineas(numLinea), AppState.GeneralParams.Nombre_Impuesto_Corto))
                                 Continue For
                             End If
                         End If
@@ -858,7 +858,7 @@ Partial Public Class ArticleImporter2
                                         familiaRow.Codigo = codFamilia
                                         tablaFamilias.AddFamiliasRow(familiaRow)
                                     Else
-                                        If rapport Then EventLogger.WriteLine(String.Format(Traduc(7660), numLinea + 1, lineas(numLinea)))
+                                        If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7660), numLinea + 1, lineas(numLinea)))
                                         Continue For
                                     End If
                                 End If
@@ -866,7 +866,7 @@ Partial Public Class ArticleImporter2
                                 ' With creation off, only a missing code other than 0 rejects the
                                 ' line.
                                 If codFamilia <> 0 Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7661), numLinea + 1, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7661), numLinea + 1, lineas(numLinea)))
                                     Continue For
                                 End If
                             End If
@@ -885,13 +885,13 @@ Partial Public Class ArticleImporter2
                                         subfamiliaRow.Codigo = codSubfamilia
                                         tablaSubFamilias.AddSubFamiliasRow(subfamiliaRow)
                                     Else
-                                        If rapport Then EventLogger.WriteLine(String.Format(Traduc(7663), numLinea + 1, lineas(numLinea)))
+                                        If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7663), numLinea + 1, lineas(numLinea)))
                                         Continue For
                                     End If
                                 End If
                             Else
                                 If codSubfamilia <> 0 Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7664), numLinea + 1, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7664), numLinea + 1, lineas(numLinea)))
                                     Continue For
                                 End If
                             End If
@@ -913,13 +913,13 @@ Partial Public Class ArticleImporter2
                                         departamentoRow.Codigo = codDepartamento
                                         tablaDepartamentos.AddDepartamentosRow(departamentoRow)
                                     Else
-                                        If rapport Then EventLogger.WriteLine(String.Format(Traduc(7596), numLinea + 1, lineas(numLinea)))
+                                        If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7596), numLinea + 1, lineas(numLinea)))
                                         Continue For
                                     End If
                                 End If
                             Else
                                 If codDepartamento <> 0 Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7597), numLinea + 1, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7597), numLinea + 1, lineas(numLinea)))
                                     Continue For
                                 End If
                             End If
@@ -938,11 +938,11 @@ Partial Public Class ArticleImporter2
                                     proveedorRow.Codigo = codProveedor
                                     tablaProveedores.AddProveedoresRow(proveedorRow)
                                 Else
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7667), numLinea + 1, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7667), numLinea + 1, lineas(numLinea)))
                                     Continue For
                                 End If
                             Else
-                                If rapport Then EventLogger.WriteLine(String.Format(Traduc(7668), numLinea + 1, lineas(numLinea)))
+                                If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7668), numLinea + 1, lineas(numLinea)))
                                 Continue For
                             End If
                         End If
@@ -1107,7 +1107,7 @@ Partial Public Class ArticleImporter2
                                     articuloRow.Codigo = codArticulo
                                     articulos.AddArticulosRow(articuloRow)
                                 Else
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
                                 End If
                             Else
                                 articulo.Leer(codArticulo)
@@ -1227,7 +1227,7 @@ Partial Public Class ArticleImporter2
                                 ' Any validation error or blocking flag rejects the update, and
                                 ' the report entry includes the error text.
                                 If errores.Length > 0 Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
                                 End If
 
                             End If
@@ -1238,12 +1238,12 @@ Partial Public Class ArticleImporter2
                                     CType(articulo.Lin(3).Rows(0), Articulos_CoeficientesRow).UPC = upc
                                 End If
                                 If Not articulo.Grabar(False, True, True, True) Then
-                                    If rapport Then EventLogger.WriteLine(String.Format(Traduc(7600), numLinea + 1, campos(0), lineas(numLinea)))
+                                    If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7600), numLinea + 1, campos(0), lineas(numLinea)))
                                 End If
 
                             End If
                         Else
-                            If rapport Then EventLogger.WriteLine(String.Format(Traduc(7601), numLinea + 1, campos(0), lineas(numLinea)))
+                            If rapport Then EventLogger.WriteRapportLine(String.Format(Traduc(7601), numLinea + 1, campos(0), lineas(numLinea)))
                         End If
                     End If
                 End If

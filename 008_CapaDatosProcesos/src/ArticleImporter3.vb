@@ -260,15 +260,15 @@ Partial Public Class ArticleImporter3
 
                 ' All options are False for every employee, so each employee gets the same
                 ' permissions label.
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_a_PLUS_Camareros, False)
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Visión_limitada_del_personal, False)
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Uso_del_Cajón_podemos_lanzarlo_y_abrirlo_con_llave, False)
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_los_informes_anular_lineas, False)
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_utilidades, False)
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_a_Recepcion_y_Almacen, False)
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_al_modulo_Cliente_VIP, False)
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_Reservas_Mesas, False)
-                ocPerfilEmpleado.azyr(SyncOptionsC.SyncOptionsCKind.Acceso_al_Mantenimiento_de_Clientes, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_a_PLUS_Camareros, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Visión_limitada_del_personal, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Uso_del_Cajón_podemos_lanzarlo_y_abrirlo_con_llave, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_los_informes_anular_lineas, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_utilidades, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_a_Recepcion_y_Almacen, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_al_modulo_Cliente_VIP, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_controlado_a_las_Reservas_Mesas, False)
+                ocPerfilEmpleado.SetOption(SyncOptionsC.SyncOptionsCKind.Acceso_al_Mantenimiento_de_Clientes, False)
 
                 ocCamarero.ahwa.NuevosPermisos = ocPerfilEmpleado.Label
 

@@ -22,12 +22,12 @@ Public Class ArticleOrderMapper
         With dr
             ' The sale department description is always looked up, even for code zero. Only the
             ' two associated lookups below are guarded.
-            Dim Descripcion_DeptoVentas As String = DepartmentLookup.Obtener_Descripcion_Departamento_Venta(.Cod_Depto_Venta, False)
+            Dim Descripcion_DeptoVentas As String = DepartmentLookup.ObtenerDescripcion(.Cod_Depto_Venta, False)
             Dim Descripcion_Depto_Asociado As String = ""
             ' A zero code means no associated department, so the description stays empty and no
             ' lookup is made.
             If .Codigo_Depto_Asoc_Combinado <> 0 Then
-                Descripcion_Depto_Asociado = DepartmentLookup.Obtener_Descripcion_Departamento_Venta(.Codigo_Depto_Asoc_Combinado, False)
+                Descripcion_Depto_Asociado = DepartmentLookup.ObtenerDescripcion(.Codigo_Depto_Asoc_Combinado, False)
             End If
 
             Dim Descripcion_Maxipantalla_Asociada As String = ""

@@ -85,7 +85,7 @@ Partial Class ArticleSearchForm
         Me.ArrowDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ArrowDownButton.ConHover = True
         Me.ArrowDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ArrowDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ArrowDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ArrowDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ArrowDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.ArrowDownButton.Image = Nothing
@@ -105,7 +105,7 @@ Partial Class ArticleSearchForm
         Me.ArrowUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ArrowUpButton.ConHover = True
         Me.ArrowUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ArrowUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Clasico
+        Me.ArrowUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ArrowUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ArrowUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.ArrowUpButton.Image = Nothing
@@ -289,7 +289,7 @@ Partial Class ArticleSearchForm
         Me.SampleSearchButton.ConHover = True
         Me.SampleSearchButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SampleSearchButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SampleSearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Busquedas
+        Me.SampleSearchButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SampleSearchButton.Image = Nothing
         Me.SampleSearchButton.Location = New System.Drawing.Point(279, 8)
         Me.SampleSearchButton.Margin = New System.Windows.Forms.Padding(4)
@@ -299,7 +299,7 @@ Partial Class ArticleSearchForm
         Me.SampleSearchButton.TabIndex = 74
         Me.SampleSearchButton.Text = "Ejemplo Búsqueda Múltiple"
         Me.SampleSearchButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SampleSearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Busquedas
+        Me.SampleSearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormTpvBuscarPlusNombre
         '

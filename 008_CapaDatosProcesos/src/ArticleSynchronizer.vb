@@ -863,7 +863,7 @@ Partial Public Class ArticleSynchronizer
             aux.ArticleData.ArtCode = respuesta_datos.Code
 
             If respuesta_datos.Success = False Then
-                ErrorMessages.AppendError(res.ErrorMessage, CType(400800, ErrorMessages.ErrorCode), Traducs.Traducs.Traduc(20781))
+                ErrorMessages.AddError(res.ErrorMessage, CType(400800, ErrorMessages.ErrorCode), Traducs.Traducs.Traduc(20781))
                 Exit Sub
             End If
         End If
@@ -1232,7 +1232,7 @@ Partial Public Class ArticleSynchronizer
         ' If the new locked record cannot be started, the exception text goes to res.ErrorMessage
         ' and nothing is saved.
         If Not val_art.NuevoConBloqueo(codigo_art) Then
-            ErrorMessages.AppendError(res.ErrorMessage, CType(400725, ErrorMessages.ErrorCode), val_art.CadenaExcepcion)
+            ErrorMessages.AddError(res.ErrorMessage, CType(400725, ErrorMessages.ErrorCode), val_art.CadenaExcepcion)
             Exit Sub
         End If
 

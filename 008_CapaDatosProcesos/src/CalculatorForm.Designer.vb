@@ -38,8 +38,7 @@ Partial Class CalculatorForm
         Me.FirstButton.Size = New System.Drawing.Size(213, 29)
         Me.FirstButton.TabIndex = 5
         Me.FirstButton.Text = "EN EFECTIVO"
-        Me.FirstButton.UseVisualStyleBackColor = False
-        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResult
+        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SecondButton
         '
@@ -49,8 +48,7 @@ Partial Class CalculatorForm
         Me.SecondButton.Size = New System.Drawing.Size(213, 29)
         Me.SecondButton.TabIndex = 6
         Me.SecondButton.Text = "CON TARJETA"
-        Me.SecondButton.UseVisualStyleBackColor = False
-        Me.SecondButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResult
+        Me.SecondButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AmountLabel
         '

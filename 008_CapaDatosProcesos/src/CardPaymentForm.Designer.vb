@@ -75,7 +75,7 @@ Partial Class CardPaymentForm
         Me.AmountLabel.Text = "350,00 €"
         Me.AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountLabel.Value = New Decimal(New Integer() {35000, 0, 0, 131072})
-        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.[Auto]
+        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountLabel.VerMoneda = True
         '
@@ -153,7 +153,7 @@ Partial Class CardPaymentForm
         Me.ExitButton.TabIndex = 56
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancel
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'RetryButton
         '

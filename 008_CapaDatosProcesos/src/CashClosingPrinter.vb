@@ -122,13 +122,13 @@ Partial Public Class SalesReports3
 
 
                 ' PROPINAS DE LOS TICKETS
-                Digito1 = zFormatStr.sDecimal(FL(0).NumericoInt1, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                Digito2 = zFormatStr.sDecimal(FL(0).NumericoInt2, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                Digito1 = zFormatStr.sDecimal(FL(0).NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                Digito2 = zFormatStr.sDecimal(FL(0).NumericoInt2, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                 ' Each count is padded to 6 characters. For example, counts 3 and 12 give "(
                 ' 3-    12)" after the label.
                 Nombre = Traduc(212).ToUpper & "(" & Digito1 & "-" & Digito2 & ")"
                 ' Amounts are right-aligned in 12 characters with two decimals.
-                Txt = zFormatStr.sDecimal(FL(0).Numerico1, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt = zFormatStr.sDecimal(FL(0).Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 Txt2 = zFormatStr.sString(Nombre, V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
                 IMP.EscribirTexto(Txt2 & Txt)
                 Importe += FL(0).Numerico1
@@ -136,19 +136,19 @@ Partial Public Class SalesReports3
 
                 ' ANULACIONES (SÓLO HOSTELERÍA)
                 If AppConfiguration.SectorHosteleria() Then
-                    Digito1 = zFormatStr.sDecimal(FL(0).NumericoInt3, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                    Digito2 = zFormatStr.sDecimal(FL(0).NumericoInt4, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    Digito1 = zFormatStr.sDecimal(FL(0).NumericoInt3, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    Digito2 = zFormatStr.sDecimal(FL(0).NumericoInt4, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                     Nombre = Traduc(6769) & "(" & Digito1 & "-" & Digito2 & ")"
-                    Txt = zFormatStr.sDecimal(FL(0).Numerico2, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    Txt = zFormatStr.sDecimal(FL(0).Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     Txt2 = zFormatStr.sString(Nombre, V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
                     IMP.EscribirTexto(Txt2 & Txt)
                     Importe += FL(0).Numerico2
 
                     ' DEVOLUCIONES EFECTO
-                    Digito1 = zFormatStr.sDecimal(FL(0).NumericoInt5, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                    Digito2 = zFormatStr.sDecimal(FL(0).NumericoInt6, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    Digito1 = zFormatStr.sDecimal(FL(0).NumericoInt5, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    Digito2 = zFormatStr.sDecimal(FL(0).NumericoInt6, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                     Nombre = Traduc(6770) & "     (" & Digito1 & "-" & Digito2 & ")"
-                    Txt = zFormatStr.sDecimal(FL(0).Numerico3, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    Txt = zFormatStr.sDecimal(FL(0).Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     Txt2 = zFormatStr.sString(Nombre, V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
                     IMP.EscribirTexto(Txt2 & Txt)
                     Importe += FL(0).Numerico3
@@ -157,10 +157,10 @@ Partial Public Class SalesReports3
                 ' This uses the same counts, amount and label as the hospitality voids line. Both
                 ' blocks add Numerico2 to Importe when both sectors are active.
                 If AppConfiguration.SectorPeluqueria() = True Then
-                    Digito1 = zFormatStr.sDecimal(FL(0).NumericoInt3, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                    Digito2 = zFormatStr.sDecimal(FL(0).NumericoInt4, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    Digito1 = zFormatStr.sDecimal(FL(0).NumericoInt3, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    Digito2 = zFormatStr.sDecimal(FL(0).NumericoInt4, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                     Nombre = Traduc(6769) & "(" & Digito1 & "-" & Digito2 & ")"
-                    Txt = zFormatStr.sDecimal(FL(0).Numerico2, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    Txt = zFormatStr.sDecimal(FL(0).Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     Txt2 = zFormatStr.sString(Nombre, V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
                     IMP.EscribirTexto(Txt2 & Txt)
                     Importe += FL(0).Numerico2
@@ -172,7 +172,7 @@ Partial Public Class SalesReports3
                 ' Total of the cash lines printed above for the active sector. For example, 10.00
                 ' + 2.50 + 5.00 prints 17.50.
                 Txt = zFormatStr.sString(Traduc(3777), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(Importe, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(Importe, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
 
                 IMP.EscribirTexto(V.Ralla)
@@ -189,7 +189,7 @@ Partial Public Class SalesReports3
                     Txt = zFormatStr.sString(Traduc(6773), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
                 End If
 
-                Txt2 = zFormatStr.sDecimal(FL(0).Numerico4, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(FL(0).Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
                 Importe += FL(0).Numerico4
 
@@ -199,17 +199,17 @@ Partial Public Class SalesReports3
                 If AppConfiguration.SectorHosteleria() Then
 
                     Txt = zFormatStr.sString(Traduc(6774), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico5, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico5, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     IMP.EscribirTexto(Txt & Txt2)
                     Importe += FL(0).Numerico5
 
                     Txt = zFormatStr.sString(Traduc(6776), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico6, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico6, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     IMP.EscribirTexto(Txt & Txt2)
                     Importe += FL(0).Numerico6
 
                     Txt = zFormatStr.sString(Traduc(6777), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico7, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico7, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     IMP.EscribirTexto(Txt & Txt2)
                     Importe += FL(0).Numerico7
 
@@ -217,36 +217,36 @@ Partial Public Class SalesReports3
 
                     If AppConfiguration.SectorPeluqueria() Then
                         Txt = zFormatStr.sString(Traduc(6774), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                        Txt2 = zFormatStr.sDecimal(FL(0).Numerico5, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                        Txt2 = zFormatStr.sDecimal(FL(0).Numerico5, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                         IMP.EscribirTexto(Txt & Txt2)
                         Importe += FL(0).Numerico5
                     End If
 
                     Txt = zFormatStr.sString("FACTURAS RECTIFICATIVAS", V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico15, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico15, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     IMP.EscribirTexto(Txt & Txt2)
                     Importe += FL(0).Numerico15
 
                     Txt = zFormatStr.sString("FACTURAS COBRADAS", V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico6, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    Txt2 = zFormatStr.sDecimal(FL(0).Numerico6, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     IMP.EscribirTexto(Txt & Txt2)
                     Importe += FL(0).Numerico6
                 End If
 
                 Txt = zFormatStr.sString(Traduc(6778), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(FL(0).Numerico8, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(FL(0).Numerico8, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
                 Importe += FL(0).Numerico8
 
 
                 Txt = zFormatStr.sString(Traduc(6779), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(FL(0).Numerico9, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(FL(0).Numerico9, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
                 Importe += FL(0).Numerico9
 
 
                 Txt = zFormatStr.sString(Traduc(6780), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(FL(0).Numerico10, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(FL(0).Numerico10, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
                 Importe += FL(0).Numerico10
 
@@ -255,18 +255,18 @@ Partial Public Class SalesReports3
                 ' This subtotal covers the sales lines only. Numerico11 is printed next and added
                 ' afterwards.
                 Txt = zFormatStr.sString(Traduc(3777), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(Importe, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(Importe, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
 
                 Txt = zFormatStr.sString(Traduc(6781), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(FL(0).Numerico11, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(FL(0).Numerico11, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
                 Importe += FL(0).Numerico11
 
                 ' This is the sales subtotal plus Numerico11. For example, 100.00 + 21.00 prints
                 ' 121.00.
                 Txt = zFormatStr.sString(Traduc(6782), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(Importe, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(Importe, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
 
                 IMP.EscribirTexto(V.Ralla)
@@ -286,7 +286,7 @@ Partial Public Class SalesReports3
             For Each FP As DsInformes.FpRow In TablaFormasPago
 
                 Txt = zFormatStr.sString(FP.Cadena1, V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(FP.Numerico1, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(FP.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
                 Total = Total + FP.Numerico1
 
@@ -295,7 +295,7 @@ Partial Public Class SalesReports3
             IMP.EscribirTexto("")
 
             Txt = zFormatStr.sString(Traduc(3777), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-            Txt2 = zFormatStr.sDecimal(Total, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+            Txt2 = zFormatStr.sDecimal(Total, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
             IMP.EscribirTexto(Txt & Txt2)
 
             IMP.EscribirTexto(V.Ralla)
@@ -314,7 +314,7 @@ Partial Public Class SalesReports3
             For Each IV As DsInformes.IvaRow In TablaIvas
 
                 Txt = zFormatStr.sString(IV.Cadena1, V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(IV.Numerico1, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(IV.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
                 Total = Total + IV.Numerico1
 
@@ -323,7 +323,7 @@ Partial Public Class SalesReports3
             IMP.EscribirTexto("")
 
             Txt = zFormatStr.sString(Traduc(3777), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-            Txt2 = zFormatStr.sDecimal(Total, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+            Txt2 = zFormatStr.sDecimal(Total, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
             IMP.EscribirTexto(Txt & Txt2)
 
             IMP.EscribirTexto(V.Ralla)
@@ -343,7 +343,7 @@ Partial Public Class SalesReports3
                 ' Each staff row's amount is added to a separate accumulator that is printed as
                 ' the staff total.
                 Txt = zFormatStr.sString(FD.Cadena1, V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-                Txt2 = zFormatStr.sDecimal(FD.Numerico1, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(FD.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 IMP.EscribirTexto(Txt & Txt2)
                 ImporteDependiente += FD.Numerico1
 
@@ -352,7 +352,7 @@ Partial Public Class SalesReports3
             IMP.EscribirTexto("")
 
             Txt = zFormatStr.sString(Traduc(6788), V.Ancho - 12, zFormatStr.TipoAlineado.Izquierda)
-            Txt2 = zFormatStr.sDecimal(ImporteDependiente, zFormatStr.TipoDecimales.Dos, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+            Txt2 = zFormatStr.sDecimal(ImporteDependiente, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
             IMP.EscribirTexto(Txt & Txt2)
 
             IMP.EscribirTexto(V.Ralla)

@@ -98,7 +98,7 @@ Partial Class CashConsoleForm
         Me.SelectAllButton.BackColor = System.Drawing.Color.Transparent
         Me.SelectAllButton.ConHover = True
         Me.SelectAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SelectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Elegante
+        Me.SelectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.SelectAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SelectAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SelectAllButton.Image = Nothing
@@ -109,7 +109,7 @@ Partial Class CashConsoleForm
         Me.SelectAllButton.TabIndex = 27
         Me.SelectAllButton.Text = "Seleccionar Todos"
         Me.SelectAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.SelectAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ClearAllButton
         '
@@ -117,7 +117,7 @@ Partial Class CashConsoleForm
         Me.ClearAllButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearAllButton.ConHover = True
         Me.ClearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Elegante
+        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ClearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ClearAllButton.Image = Nothing
@@ -128,7 +128,7 @@ Partial Class CashConsoleForm
         Me.ClearAllButton.TabIndex = 28
         Me.ClearAllButton.Text = "Quitar todos"
         Me.ClearAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.ClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PrintSummaryCheck
         '
@@ -154,7 +154,7 @@ Partial Class CashConsoleForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayudas
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(223, 12)
         Me.HelpButton.Name = "cmdAyuda"
@@ -163,7 +163,7 @@ Partial Class CashConsoleForm
         Me.HelpButton.TabIndex = 29
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.TextoIcono
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'CloseDayButton
         '
@@ -181,7 +181,7 @@ Partial Class CashConsoleForm
         Me.CloseDayButton.TabIndex = 26
         Me.CloseDayButton.Text = "Cerrar Día"
         Me.CloseDayButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CloseDayButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.CloseDayButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CloseShiftButton
         '
@@ -199,7 +199,7 @@ Partial Class CashConsoleForm
         Me.CloseShiftButton.TabIndex = 25
         Me.CloseShiftButton.Text = "Cerrar Turno"
         Me.CloseShiftButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CloseShiftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Texto
+        Me.CloseShiftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -217,7 +217,7 @@ Partial Class CashConsoleForm
         Me.ExitButton.TabIndex = 22
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SoloImagen
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'LinesGrid
         '

@@ -78,7 +78,7 @@ Partial Class CashCountForm
         Me.AcceptButton.TabIndex = 5
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotónAceptar
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'PaymentTypeLabel
         '
@@ -115,7 +115,7 @@ Partial Class CashCountForm
         Me.AmountLabel.TabIndex = 3
         Me.AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.AmountLabel.Value = Nothing
-        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimales2
+        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'PromptLabel
@@ -144,9 +144,9 @@ Partial Class CashCountForm
         Me.CalculatorPad.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.CalculatorPad.ColorTexto = System.Drawing.Color.Empty
         Me.CalculatorPad.EnabledTeclas = True
-        Me.CalculatorPad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.BotonesTipoObelisco
+        Me.CalculatorPad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.CalculatorPad.ForeColorPantalla = System.Drawing.Color.White
-        Me.CalculatorPad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangulo
+        Me.CalculatorPad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.CalculatorPad.LabCal = ""
         Me.CalculatorPad.Location = New System.Drawing.Point(298, 6)
         Me.CalculatorPad.MargenDer = 3

@@ -135,7 +135,7 @@ Partial Class CashDrawerAccountingForm
         Me.ViewAccountingButton.BackColor = System.Drawing.Color.Transparent
         Me.ViewAccountingButton.ConHover = True
         Me.ViewAccountingButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ViewAccountingButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangulo
+        Me.ViewAccountingButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ViewAccountingButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ViewAccountingButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.ViewAccountingButton.Image = Nothing
@@ -154,7 +154,7 @@ Partial Class CashDrawerAccountingForm
         Me.SendToStackerButton.BackColor = System.Drawing.Color.Transparent
         Me.SendToStackerButton.ConHover = True
         Me.SendToStackerButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SendToStackerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangulo
+        Me.SendToStackerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.SendToStackerButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SendToStackerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.SendToStackerButton.Image = Nothing
@@ -173,7 +173,7 @@ Partial Class CashDrawerAccountingForm
         Me.UtilitiesButton.BackColor = System.Drawing.Color.Transparent
         Me.UtilitiesButton.ConHover = True
         Me.UtilitiesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UtilitiesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangulo
+        Me.UtilitiesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UtilitiesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UtilitiesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.UtilitiesButton.Image = Nothing
@@ -192,7 +192,7 @@ Partial Class CashDrawerAccountingForm
         Me.RefillButton.BackColor = System.Drawing.Color.Transparent
         Me.RefillButton.ConHover = True
         Me.RefillButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RefillButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangulo
+        Me.RefillButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.RefillButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RefillButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.RefillButton.Image = Nothing
@@ -229,7 +229,7 @@ Partial Class CashDrawerAccountingForm
         Me.TotalLabel.Text = "88888,00 €"
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.D2
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalLabel.VerMoneda = True
         '
@@ -239,9 +239,9 @@ Partial Class CashDrawerAccountingForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangulo
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SALIDA
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(494, 536)
         Me.ExitButton.Name = "BtnAceptar"
@@ -296,7 +296,7 @@ Partial Class CashDrawerAccountingForm
         Me.CancelEntryButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelEntryButton.ConHover = True
         Me.CancelEntryButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelEntryButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Rectangulo
+        Me.CancelEntryButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.CancelEntryButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelEntryButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.CancelEntryButton.Image = Nothing

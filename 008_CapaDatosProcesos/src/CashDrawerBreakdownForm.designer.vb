@@ -112,7 +112,7 @@ Partial Class CashDrawerBreakdownForm
         Me.StackerAmountLabel.Text = "88888,00 €"
         Me.StackerAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StackerAmountLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.StackerAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda_6
+        Me.StackerAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.StackerAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.StackerAmountLabel.VerMoneda = True
         '
@@ -128,7 +128,7 @@ Partial Class CashDrawerBreakdownForm
         Me.StoreAmountLabel.Text = "88888,00 €"
         Me.StoreAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StoreAmountLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.StoreAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda_6
+        Me.StoreAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.StoreAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.StoreAmountLabel.VerMoneda = True
         '
@@ -144,7 +144,7 @@ Partial Class CashDrawerBreakdownForm
         Me.TotalAmountLabel.Text = "88888,00 €"
         Me.TotalAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalAmountLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda_6
+        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalAmountLabel.VerMoneda = True
         '
@@ -217,7 +217,7 @@ Partial Class CashDrawerBreakdownForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Negro
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cerrar
         Me.ExitButton.Image = Nothing
@@ -228,7 +228,7 @@ Partial Class CashDrawerBreakdownForm
         Me.ExitButton.TabIndex = 182
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.btnDetalle
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'FormCajonAutomaticoDesglose
         '

@@ -129,7 +129,7 @@ Partial Class CashDrawerBreakdownForm2
         Me.PreferredTotalLabel.Text = "88888,00 €"
         Me.PreferredTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.PreferredTotalLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.PreferredTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.PreferredTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PreferredTotalLabel.VerFechaLimite = New Date(0L)
         Me.PreferredTotalLabel.VerMoneda = True
         '
@@ -139,7 +139,7 @@ Partial Class CashDrawerBreakdownForm2
         Me.CancelarButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelarButton.ConHover = True
         Me.CancelarButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.CancelarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.CancelarButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelarButton.Image = Nothing
@@ -150,7 +150,7 @@ Partial Class CashDrawerBreakdownForm2
         Me.CancelarButton.TabIndex = 193
         Me.CancelarButton.Text = "CANCELAR"
         Me.CancelarButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Naranja
+        Me.CancelarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ErrorCajonLabel
         '
@@ -216,7 +216,7 @@ Partial Class CashDrawerBreakdownForm2
         Me.PaymentTotalLabel.Text = "88888,00 €"
         Me.PaymentTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.PaymentTotalLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.PaymentTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.PaymentTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaymentTotalLabel.VerFechaLimite = New Date(0L)
         Me.PaymentTotalLabel.VerMoneda = True
         '
@@ -226,7 +226,7 @@ Partial Class CashDrawerBreakdownForm2
         Me.AceptarButton.BackColor = System.Drawing.Color.Transparent
         Me.AceptarButton.ConHover = True
         Me.AceptarButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AceptarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.AceptarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.AceptarButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AceptarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AceptarButton.Image = Nothing
@@ -237,7 +237,7 @@ Partial Class CashDrawerBreakdownForm2
         Me.AceptarButton.TabIndex = 182
         Me.AceptarButton.Text = "ACEPTAR"
         Me.AceptarButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AceptarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Naranja
+        Me.AceptarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CashDrawerBreakdownForm2
         '

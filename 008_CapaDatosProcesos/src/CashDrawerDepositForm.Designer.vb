@@ -44,7 +44,7 @@ Partial Class CashDrawerDepositForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GuardarCerrar
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(233, 12)
         Me.AcceptButton.Name = "BtnAceptar"
@@ -53,7 +53,7 @@ Partial Class CashDrawerDepositForm
         Me.AcceptButton.TabIndex = 181
         Me.AcceptButton.Text = "ACEPTAR"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Negro
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'Panel1
         '
@@ -79,7 +79,7 @@ Partial Class CashDrawerDepositForm
         Me.TotalAmountLabel.Text = "88888,00 €"
         Me.TotalAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalAmountLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalAmountLabel.VerMoneda = True
         '

@@ -32,9 +32,7 @@ Partial Class CashDrawerForm
         '
         'LabelFormat
         '
-        Me.LabelFormat.CurrencyCulture = Nothing
-        Me.LabelFormat.CurrencySymbol = "€"
-        Me.LabelFormat.DecimalPlaces = 2
+        Me.LabelFormat.VerDecimales2 = 2
         Me.LabelFormat.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.0!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LabelFormat.Location = New System.Drawing.Point(220, 73)
         Me.LabelFormat.Name = "LabelFormat"
@@ -42,7 +40,7 @@ Partial Class CashDrawerForm
         Me.LabelFormat.TabIndex = 70
         Me.LabelFormat.Text = "1150,00 €"
         Me.LabelFormat.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LabelFormat.UseCurrencySimbol = True
+        Me.LabelFormat.VerMoneda = True
         '
         'TitleLabel
         '

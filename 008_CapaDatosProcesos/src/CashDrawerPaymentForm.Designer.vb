@@ -63,7 +63,7 @@ Partial Class CashDrawerPaymentForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Consultar
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(471, 13)
         Me.AcceptButton.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
@@ -100,9 +100,9 @@ Partial Class CashDrawerPaymentForm
         Me.ManualPaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.ManualPaymentButton.ConHover = True
         Me.ManualPaymentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ManualPaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Alternativo
+        Me.ManualPaymentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.ManualPaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ManualPaymentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Imagen
+        Me.ManualPaymentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ManualPaymentButton.Image = Nothing
         Me.ManualPaymentButton.Location = New System.Drawing.Point(186, 240)
         Me.ManualPaymentButton.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
@@ -167,7 +167,7 @@ Partial Class CashDrawerPaymentForm
         Me.FinishManualButton.ConHover = True
         Me.FinishManualButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.FinishManualButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FinishManualButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Imagen
+        Me.FinishManualButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FinishManualButton.Image = Nothing
         Me.FinishManualButton.Location = New System.Drawing.Point(352, 108)
         Me.FinishManualButton.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
@@ -191,7 +191,7 @@ Partial Class CashDrawerPaymentForm
         Me.ManualPaidValue.Text = "88888,00 €"
         Me.ManualPaidValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ManualPaidValue.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.ManualPaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Monetarios
+        Me.ManualPaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ManualPaidValue.VerFechaLimite = New Date(CType(0, Long))
         Me.ManualPaidValue.VerMoneda = True
         '
@@ -219,7 +219,7 @@ Partial Class CashDrawerPaymentForm
         Me.DrawerPaidValue.Text = "88888,00 €"
         Me.DrawerPaidValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.DrawerPaidValue.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.DrawerPaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Monetarios
+        Me.DrawerPaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DrawerPaidValue.VerFechaLimite = New Date(CType(0, Long))
         Me.DrawerPaidValue.VerMoneda = True
         '
@@ -259,7 +259,7 @@ Partial Class CashDrawerPaymentForm
         Me.ChangeValue.Text = "88888,00 €"
         Me.ChangeValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ChangeValue.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.ChangeValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Monetarios
+        Me.ChangeValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ChangeValue.VerFechaLimite = New Date(CType(0, Long))
         Me.ChangeValue.VerMoneda = True
         '
@@ -295,7 +295,7 @@ Partial Class CashDrawerPaymentForm
         Me.ShortfallValue.Text = "88888,00 €"
         Me.ShortfallValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ShortfallValue.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.ShortfallValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Monetarios
+        Me.ShortfallValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ShortfallValue.VerFechaLimite = New Date(CType(0, Long))
         Me.ShortfallValue.VerMoneda = True
         '
@@ -323,7 +323,7 @@ Partial Class CashDrawerPaymentForm
         Me.PaidValue.Text = "88888,00 €"
         Me.PaidValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.PaidValue.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.PaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Monetarios
+        Me.PaidValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaidValue.VerFechaLimite = New Date(CType(0, Long))
         Me.PaidValue.VerMoneda = True
         '
@@ -351,7 +351,7 @@ Partial Class CashDrawerPaymentForm
         Me.TotalDueValue.Text = "88888,00 €"
         Me.TotalDueValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalDueValue.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.TotalDueValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Monetarios
+        Me.TotalDueValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalDueValue.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalDueValue.VerMoneda = True
         '
@@ -374,7 +374,7 @@ Partial Class CashDrawerPaymentForm
         Me.ClearButton.ConHover = True
         Me.ClearButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Imagen
+        Me.ClearButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ClearButton.Image = Nothing
         Me.ClearButton.Location = New System.Drawing.Point(246, 13)
         Me.ClearButton.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)

@@ -119,7 +119,7 @@ Partial Class CashDrawerPaymentForm2
         Me.ManualPaidLabel.Text = "88888,00 €"
         Me.ManualPaidLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ManualPaidLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.ManualPaidLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.ManualPaidLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ManualPaidLabel.VerFechaLimite = New Date(0L)
         Me.ManualPaidLabel.VerMoneda = True
         '
@@ -147,7 +147,7 @@ Partial Class CashDrawerPaymentForm2
         Me.DrawerPaidLabel.Text = "88888,00 €"
         Me.DrawerPaidLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.DrawerPaidLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.DrawerPaidLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.DrawerPaidLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DrawerPaidLabel.VerFechaLimite = New Date(0L)
         Me.DrawerPaidLabel.VerMoneda = True
         '
@@ -187,7 +187,7 @@ Partial Class CashDrawerPaymentForm2
         Me.ManualTotalLabel.Text = "88888,00 €"
         Me.ManualTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ManualTotalLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.ManualTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.ManualTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ManualTotalLabel.VerFechaLimite = New Date(0L)
         Me.ManualTotalLabel.VerMoneda = True
         '
@@ -224,7 +224,7 @@ Partial Class CashDrawerPaymentForm2
         Me.ErrorValueLabel.Text = "88888,00 €"
         Me.ErrorValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ErrorValueLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.ErrorValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.ErrorValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ErrorValueLabel.VerFechaLimite = New Date(0L)
         Me.ErrorValueLabel.VerMoneda = True
         Me.ErrorValueLabel.Visible = False
@@ -255,7 +255,7 @@ Partial Class CashDrawerPaymentForm2
         Me.PaidAmountLabel.Text = "88888,00 €"
         Me.PaidAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.PaidAmountLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.PaidAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.PaidAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PaidAmountLabel.VerFechaLimite = New Date(0L)
         Me.PaidAmountLabel.VerMoneda = True
         '
@@ -283,7 +283,7 @@ Partial Class CashDrawerPaymentForm2
         Me.TotalAmountLabel.Text = "88888,00 €"
         Me.TotalAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalAmountLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Cantidad
+        Me.TotalAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalAmountLabel.VerFechaLimite = New Date(0L)
         Me.TotalAmountLabel.VerMoneda = True
         '

@@ -176,7 +176,7 @@ Partial Class CashDrawerRechargeForm
         Me.TotalLabel.Text = "88888,00 €"
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalLabel.VerMoneda = True
         '

@@ -185,7 +185,7 @@ Partial Class CashDrawerTestForm
         Me.ResetCountersButton.BackColor = System.Drawing.Color.Transparent
         Me.ResetCountersButton.ConHover = True
         Me.ResetCountersButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResetCountersButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.ResetCountersButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ResetCountersButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResetCountersButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ResetCountersButton.Image = Nothing
@@ -204,7 +204,7 @@ Partial Class CashDrawerTestForm
         Me.ReloadCoinsButton.BackColor = System.Drawing.Color.Transparent
         Me.ReloadCoinsButton.ConHover = True
         Me.ReloadCoinsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ReloadCoinsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.ReloadCoinsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ReloadCoinsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReloadCoinsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ReloadCoinsButton.Image = Nothing
@@ -223,7 +223,7 @@ Partial Class CashDrawerTestForm
         Me.ChangeButton.BackColor = System.Drawing.Color.Transparent
         Me.ChangeButton.ConHover = True
         Me.ChangeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ChangeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.ChangeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ChangeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChangeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ChangeButton.Image = Nothing
@@ -242,7 +242,7 @@ Partial Class CashDrawerTestForm
         Me.EmptyStackerButton.BackColor = System.Drawing.Color.Transparent
         Me.EmptyStackerButton.ConHover = True
         Me.EmptyStackerButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EmptyStackerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.EmptyStackerButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.EmptyStackerButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EmptyStackerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.EmptyStackerButton.Image = Nothing
@@ -261,7 +261,7 @@ Partial Class CashDrawerTestForm
         Me.CollectCashBoxFundButton.BackColor = System.Drawing.Color.Transparent
         Me.CollectCashBoxFundButton.ConHover = True
         Me.CollectCashBoxFundButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CollectCashBoxFundButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.CollectCashBoxFundButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.CollectCashBoxFundButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CollectCashBoxFundButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CollectCashBoxFundButton.Image = Nothing
@@ -280,7 +280,7 @@ Partial Class CashDrawerTestForm
         Me.AccountingButton.BackColor = System.Drawing.Color.Transparent
         Me.AccountingButton.ConHover = True
         Me.AccountingButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AccountingButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.AccountingButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.AccountingButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AccountingButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AccountingButton.Image = Nothing
@@ -299,7 +299,7 @@ Partial Class CashDrawerTestForm
         Me.CollectAllButton.BackColor = System.Drawing.Color.Transparent
         Me.CollectAllButton.ConHover = True
         Me.CollectAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CollectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.CollectAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.CollectAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CollectAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CollectAllButton.Image = Nothing
@@ -318,7 +318,7 @@ Partial Class CashDrawerTestForm
         Me.CashInButton.BackColor = System.Drawing.Color.Transparent
         Me.CashInButton.ConHover = True
         Me.CashInButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CashInButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.CashInButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.CashInButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CashInButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CashInButton.Image = Nothing
@@ -337,7 +337,7 @@ Partial Class CashDrawerTestForm
         Me.CollectAmountButton.BackColor = System.Drawing.Color.Transparent
         Me.CollectAmountButton.ConHover = True
         Me.CollectAmountButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CollectAmountButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.CollectAmountButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.CollectAmountButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CollectAmountButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CollectAmountButton.Image = Nothing
@@ -362,7 +362,7 @@ Partial Class CashDrawerTestForm
         Me.StackerLabel.Text = "88888,00 €"
         Me.StackerLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StackerLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.StackerLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Automatico
+        Me.StackerLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.StackerLabel.VerFechaLimite = New Date(0L)
         Me.StackerLabel.VerMoneda = True
         '
@@ -372,7 +372,7 @@ Partial Class CashDrawerTestForm
         Me.PayAmountButton.BackColor = System.Drawing.Color.Transparent
         Me.PayAmountButton.ConHover = True
         Me.PayAmountButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PayAmountButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.PayAmountButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.PayAmountButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PayAmountButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.PayAmountButton.Image = Nothing
@@ -415,7 +415,7 @@ Partial Class CashDrawerTestForm
         Me.ResetButton.BackColor = System.Drawing.Color.Transparent
         Me.ResetButton.ConHover = True
         Me.ResetButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResetButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.ResetButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ResetButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResetButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ResetButton.Image = Nothing
@@ -434,7 +434,7 @@ Partial Class CashDrawerTestForm
         Me.ClearButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearButton.ConHover = True
         Me.ClearButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.ClearButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ClearButton.Image = Nothing
@@ -459,7 +459,7 @@ Partial Class CashDrawerTestForm
         Me.WarehouseLabel.Text = "88888,00 €"
         Me.WarehouseLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.WarehouseLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.WarehouseLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Automatico
+        Me.WarehouseLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.WarehouseLabel.VerFechaLimite = New Date(0L)
         Me.WarehouseLabel.VerMoneda = True
         '
@@ -475,7 +475,7 @@ Partial Class CashDrawerTestForm
         Me.TotalLabel.Text = "88888,00 €"
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Automatico
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalLabel.VerFechaLimite = New Date(0L)
         Me.TotalLabel.VerMoneda = True
         '
@@ -497,7 +497,7 @@ Partial Class CashDrawerTestForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ExitButton.Image = Nothing
@@ -516,7 +516,7 @@ Partial Class CashDrawerTestForm
         Me.BackOfficeButton.BackColor = System.Drawing.Color.Transparent
         Me.BackOfficeButton.ConHover = True
         Me.BackOfficeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BackOfficeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Moderno
+        Me.BackOfficeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.BackOfficeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BackOfficeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BackOfficeButton.Image = Nothing

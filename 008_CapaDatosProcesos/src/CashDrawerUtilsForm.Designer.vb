@@ -56,7 +56,7 @@ Partial Class CashDrawerUtilsForm
         Me.ExitButton.BackColor = System.Drawing.Color.Transparent
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.DegradadoNaranjaSinBordes
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ExitButton.Image = Nothing
@@ -67,7 +67,7 @@ Partial Class CashDrawerUtilsForm
         Me.ExitButton.TabIndex = 181
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SobrePanelDegradado
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ErrorLabel
         '
@@ -135,7 +135,7 @@ Partial Class CashDrawerUtilsForm
         Me.ChangeButton.BackColor = System.Drawing.Color.Transparent
         Me.ChangeButton.ConHover = True
         Me.ChangeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ChangeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.DegradadoNaranjaSinBordes
+        Me.ChangeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ChangeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChangeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ChangeButton.Image = Nothing
@@ -146,7 +146,7 @@ Partial Class CashDrawerUtilsForm
         Me.ChangeButton.TabIndex = 191
         Me.ChangeButton.Text = "CAMBIO"
         Me.ChangeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ChangeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SobrePanelDegradado
+        Me.ChangeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AccountingButton
         '
@@ -154,7 +154,7 @@ Partial Class CashDrawerUtilsForm
         Me.AccountingButton.BackColor = System.Drawing.Color.Transparent
         Me.AccountingButton.ConHover = True
         Me.AccountingButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AccountingButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.DegradadoNaranjaSinBordes
+        Me.AccountingButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.AccountingButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AccountingButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.AccountingButton.Image = Nothing
@@ -165,7 +165,7 @@ Partial Class CashDrawerUtilsForm
         Me.AccountingButton.TabIndex = 190
         Me.AccountingButton.Text = "CONTABILIDAD"
         Me.AccountingButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AccountingButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SobrePanelDegradado
+        Me.AccountingButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ClearButton
         '
@@ -173,7 +173,7 @@ Partial Class CashDrawerUtilsForm
         Me.ClearButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearButton.ConHover = True
         Me.ClearButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.DegradadoNaranjaSinBordes
+        Me.ClearButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ClearButton.Image = Nothing
@@ -184,7 +184,7 @@ Partial Class CashDrawerUtilsForm
         Me.ClearButton.TabIndex = 189
         Me.ClearButton.Text = "LIMPIAR"
         Me.ClearButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SobrePanelDegradado
+        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ResetButton
         '
@@ -192,7 +192,7 @@ Partial Class CashDrawerUtilsForm
         Me.ResetButton.BackColor = System.Drawing.Color.Transparent
         Me.ResetButton.ConHover = True
         Me.ResetButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResetButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.DegradadoNaranjaSinBordes
+        Me.ResetButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.ResetButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResetButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ResetButton.Image = Nothing
@@ -203,7 +203,7 @@ Partial Class CashDrawerUtilsForm
         Me.ResetButton.TabIndex = 188
         Me.ResetButton.Text = "REINICIAR"
         Me.ResetButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ResetButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SobrePanelDegradado
+        Me.ResetButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'EmptyAllButton
         '
@@ -211,7 +211,7 @@ Partial Class CashDrawerUtilsForm
         Me.EmptyAllButton.BackColor = System.Drawing.Color.Transparent
         Me.EmptyAllButton.ConHover = True
         Me.EmptyAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EmptyAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.DegradadoNaranjaSinBordes
+        Me.EmptyAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.EmptyAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EmptyAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.EmptyAllButton.Image = Nothing
@@ -222,7 +222,7 @@ Partial Class CashDrawerUtilsForm
         Me.EmptyAllButton.TabIndex = 204
         Me.EmptyAllButton.Text = "VACIAR COMPLETAMENTE"
         Me.EmptyAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.EmptyAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SobrePanelDegradado
+        Me.EmptyAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BackOfficeButton
         '
@@ -230,7 +230,7 @@ Partial Class CashDrawerUtilsForm
         Me.BackOfficeButton.BackColor = System.Drawing.Color.Transparent
         Me.BackOfficeButton.ConHover = True
         Me.BackOfficeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BackOfficeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.DegradadoNaranjaSinBordes
+        Me.BackOfficeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.BackOfficeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BackOfficeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.BackOfficeButton.Image = Nothing
@@ -241,7 +241,7 @@ Partial Class CashDrawerUtilsForm
         Me.BackOfficeButton.TabIndex = 205
         Me.BackOfficeButton.Text = "BACKOFFICE"
         Me.BackOfficeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BackOfficeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SobrePanelDegradado
+        Me.BackOfficeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'JamManagementButton
         '
@@ -249,7 +249,7 @@ Partial Class CashDrawerUtilsForm
         Me.JamManagementButton.BackColor = System.Drawing.Color.Transparent
         Me.JamManagementButton.ConHover = True
         Me.JamManagementButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.JamManagementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.DegradadoNaranjaSinBordes
+        Me.JamManagementButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.JamManagementButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.JamManagementButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.JamManagementButton.Image = Nothing
@@ -260,7 +260,7 @@ Partial Class CashDrawerUtilsForm
         Me.JamManagementButton.TabIndex = 206
         Me.JamManagementButton.Text = "GESTIÓN DE ATASCOS"
         Me.JamManagementButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.JamManagementButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SobrePanelDegradado
+        Me.JamManagementButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormCajonAutomaticoUtilsSimple
         '

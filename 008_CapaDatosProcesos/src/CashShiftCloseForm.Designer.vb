@@ -191,7 +191,7 @@ Partial Class CashShiftCloseForm
         Me.CloseShiftButton.ConHover = True
         Me.CloseShiftButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CloseShiftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseShiftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.CloseShiftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.CloseShiftButton.Image = Nothing
         Me.CloseShiftButton.Location = New System.Drawing.Point(295, 14)
         Me.CloseShiftButton.Name = "BotonCerrarTurno"
@@ -200,7 +200,7 @@ Partial Class CashShiftCloseForm
         Me.CloseShiftButton.TabIndex = 24
         Me.CloseShiftButton.Text = "Cerrar Turno"
         Me.CloseShiftButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CloseShiftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.CloseShiftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'CloseDayButton
         '
@@ -209,7 +209,7 @@ Partial Class CashShiftCloseForm
         Me.CloseDayButton.ConHover = True
         Me.CloseDayButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CloseDayButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CloseDayButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Grabar
+        Me.CloseDayButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.CloseDayButton.Image = Nothing
         Me.CloseDayButton.Location = New System.Drawing.Point(433, 14)
         Me.CloseDayButton.Name = "BotonCerrarDia"
@@ -218,7 +218,7 @@ Partial Class CashShiftCloseForm
         Me.CloseDayButton.TabIndex = 23
         Me.CloseDayButton.Text = "Cerrar Día"
         Me.CloseDayButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CloseDayButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Grabar
+        Me.CloseDayButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'ExitButton
         '

@@ -69,10 +69,10 @@ Partial Class ChangeForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Blanco
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.BicoloresOscurosDefinido
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Circular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(762, 17)
         Me.Calculator.MargenDer = 3
@@ -166,7 +166,7 @@ Partial Class ChangeForm
         Me.ChangeTotalLabel.Text = "88888,00 €"
         Me.ChangeTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ChangeTotalLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.ChangeTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Precio
+        Me.ChangeTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ChangeTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.ChangeTotalLabel.VerMoneda = True
         '
@@ -234,7 +234,7 @@ Partial Class ChangeForm
         Me.EnteredTotalLabel.Text = "88888,00 €"
         Me.EnteredTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.EnteredTotalLabel.Value = New Decimal(New Integer() {8888800, 0, 0, 131072})
-        Me.EnteredTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Precio
+        Me.EnteredTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.EnteredTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.EnteredTotalLabel.VerMoneda = True
         '

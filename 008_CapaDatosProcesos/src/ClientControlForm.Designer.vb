@@ -326,7 +326,7 @@ Partial Class ClientControlForm
         Me.CopyDataButton.TabIndex = 50
         Me.CopyDataButton.Text = "Copiar Datos Para Envío"
         Me.CopyDataButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CopyDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPersonalizado
+        Me.CopyDataButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         Me.CopyDataButton.Visible = False
         '
         'Funcion1
@@ -363,7 +363,7 @@ Partial Class ClientControlForm
         Me.ClientCardButton.TabIndex = 47
         Me.ClientCardButton.Text = "Ficha Cliente"
         Me.ClientCardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClientCardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPersonalizado
+        Me.ClientCardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Funcion5
         '
@@ -381,7 +381,7 @@ Partial Class ClientControlForm
         Me.SaveSelectButton.TabIndex = 46
         Me.SaveSelectButton.Text = "Grabar/Selec."
         Me.SaveSelectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveSelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPersonalizado
+        Me.SaveSelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GClientes
         '

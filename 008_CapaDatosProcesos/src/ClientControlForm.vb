@@ -44,7 +44,7 @@ Partial Public Class ClientControlForm
 
         ' Grid rules: existing lines can be changed, but lines cannot be deleted or added through
         ' this restriction.
-        Dim vRestrGrid As New zClsRestriccion(zModTipos.TipoRes.Mto_Grid)
+        Dim vRestrGrid As New zClsRestriccion(zModTipos.TipoRes.GridEditable)
 
         vRestrGrid.GridPermitirBorrarLineas = False
         vRestrGrid.GridPermitirModificarLineas = True
@@ -134,75 +134,75 @@ Partial Public Class ClientControlForm
         vTipoNuevaEdicio = vTipoNuevaEdicion
 
         ' 1-Clientes.Codigo_Postal
-        Dim vRestr1 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr1 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr1.ColumnaBotonBusqueda = True
         vRestr1.SQL_Tabla = "Poblaciones"
         vRestr1.SQL_Columnas = "Codigo,Poblacion,Provincia"
 
 
         ' 2-Clientes.Forma_Pago
-        Dim vRestr2 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr2 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr2.ColumnaBotonBusqueda = True
         vRestr2.SQL_Tabla = "FormasDePago"
         vRestr2.SQL_Columnas = "Codigo,Descripcion"
 
         ' 3-Clientes.Representante
-        Dim vRestr3 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr3 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr3.ColumnaBotonBusqueda = True
         vRestr3.SQL_Tabla = "Representantes"
         vRestr3.SQL_Columnas = "Codigo,Nombre"
 
         ' 4-Clientes.Zona
-        Dim vRestr4 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr4 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr4.ColumnaBotonBusqueda = True
         vRestr4.SQL_Tabla = "Zonas_Facturacion"
         vRestr4.SQL_Columnas = "Codigo,Descripcion"
 
 
         ' 6-Clientes.Codigo_Iva
-        Dim vRestr6 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr6 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr6.ColumnaBotonBusqueda = True
         vRestr6.SQL_Tabla = "Iva"
         vRestr6.SQL_Columnas = "Codigo,Iva,Recargo"
 
 
         ' 10-Clientes.Tipo_Remesa
-        Dim vRestr7 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr7 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr7.ColumnaBotonBusqueda = True
         vRestr7.SQL_Tabla = "Tipos_Remesas"
         vRestr7.SQL_Columnas = "Codigo,Descripcion"
 
 
         ' 15-Clientes.Tipo_Cliente
-        Dim vRestr8 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr8 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr8.ColumnaBotonBusqueda = True
         vRestr8.SQL_Tabla = "Tipos_Clientes"
         vRestr8.SQL_Columnas = "Codigo,Descripcion"
 
         ' 16-Clientes.Relaciones_Publicas
-        Dim vRestr9 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr9 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr9.ColumnaBotonBusqueda = True
         vRestr9.SQL_Tabla = "Relaciones_Publicas"
         vRestr9.SQL_Columnas = "Codigo,Nombre"
 
         ' 17-Clientes.ClienteDePago_EnTicketsPendientes
-        Dim vRestr10 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr10 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr10.ColumnaBotonBusqueda = True
         vRestr10.SQL_Tabla = "Clientes"
         vRestr10.SQL_Columnas = "Codigo,Nombre_Fiscal,Nombre_Comercial,Nif,Codigo_Postal,Tel_Fijo,Tel_Movil"
 
-        Dim vRestr12 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr12 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr12.ColumnaBotonBusqueda = True
         vRestr12.SQL_Tabla = "Calles"
         vRestr12.SQL_Columnas = "Codigo,Nombre_Calle,Num_Inicial_Par,Num_Final_Par,Num_Inicial_Impar,Num_Final_Impar,Codigo_Zona,Poblacion"
 
-        Dim vRestr13 As New zClsRestriccion(zModTipos.TipoRes.Busqueda)
+        Dim vRestr13 As New zClsRestriccion(zModTipos.TipoRes.ColumnaBotonBusqueda)
         vRestr13.ColumnaBotonBusqueda = True
         vRestr13.SQL_Tabla = "Tarifas"
         vRestr13.SQL_Columnas = "Codigo,Descripcion"
 
 
-        vClsRestAsigFiltros.AddGrid(ClientsGrid, TipoRes.Mto_Grid, vRestrGrid)
+        vClsRestAsigFiltros.AddGrid(ClientsGrid, TipoRes.GridEditable, vRestrGrid)
         vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "CodigoPaisResidencia_Cliente", TipoRes.Grid, 0, Nothing)
         vClsRestAsigFiltros.AddGridR(Me.ClientsGrid, "TipoDocumento_Cliente", TipoRes.Grid, 1, Nothing)
         ' vRestr1 is shared by both postcode columns, so the normal and delivery postcodes search

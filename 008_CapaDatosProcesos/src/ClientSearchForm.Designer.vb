@@ -322,9 +322,9 @@ Partial Class ClientSearchForm
         Me.ScrollDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollDownButton.ConHover = True
         Me.ScrollDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relleno
+        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ScrollDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.PaginaAbajo
+        Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.ScrollDownButton.Image = Nothing
         Me.ScrollDownButton.Location = New System.Drawing.Point(4, 204)
         Me.ScrollDownButton.Margin = New System.Windows.Forms.Padding(4)
@@ -339,9 +339,9 @@ Partial Class ClientSearchForm
         Me.ScrollUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollUpButton.ConHover = True
         Me.ScrollUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relleno
+        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ScrollUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.PaginaArriba
+        Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.ScrollUpButton.Image = Nothing
         Me.ScrollUpButton.Location = New System.Drawing.Point(4, 3)
         Me.ScrollUpButton.Margin = New System.Windows.Forms.Padding(4)

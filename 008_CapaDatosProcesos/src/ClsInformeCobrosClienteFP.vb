@@ -58,7 +58,7 @@ Partial Public Class DeliveryNoteListing
         If ParametroSQL("OpcionListar") = "'G'" Then
 
             Dim strComparadorTerminal As String = ""
-            strComparadorTerminal = GroupFilterBuilder.RangoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+            strComparadorTerminal = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
             If (strComparadorTerminal.Trim = "()") Then strComparadorTerminal = " (Terminal = 0) "
             If ParametroSQL("Turno") = "'T'" Then
                 strFiltro = "Tipo = 3" & " AND" & strComparadorTerminal & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")

@@ -130,11 +130,11 @@ Partial Public Class SalesReports3
                             If Marcas(j) = "X" Then
                                 ' Fields are 10, 7, 4, 7 and 8 characters wide, joined by single
                                 ' spaces.
-                                CadenaFecha = zFormatStr.sFecha(FechaAnterior, zFormatStr.TipoFecha.Corta, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
-                                Cadena = zFormatStr.sDecimal(BasesIva(j), zFormatStr.TipoDecimales.Importe, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                                Cadena1 = zFormatStr.sDecimal(PorcentajesIva(j), zFormatStr.TipoDecimales.Importe, 2, True, False, 4, zFormatStr.TipoAlineado.Derecha)
-                                Cadena2 = zFormatStr.sDecimal(ImportesIva(j), zFormatStr.TipoDecimales.Importe, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                                Cadena3 = zFormatStr.sDecimal(TotalesIva(j), zFormatStr.TipoDecimales.Importe, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                                CadenaFecha = zFormatStr.sFecha(FechaAnterior, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                                Cadena = zFormatStr.sDecimal(BasesIva(j), zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                                Cadena1 = zFormatStr.sDecimal(PorcentajesIva(j), zFormatStr.TipoDecimales.Basico, 2, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                                Cadena2 = zFormatStr.sDecimal(ImportesIva(j), zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                                Cadena3 = zFormatStr.sDecimal(TotalesIva(j), zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                                 ' The date appears only on a day's first line. Later lines are
                                 ' indented 11 spaces to line up with the 10-character date plus
                                 ' its separator.
@@ -272,11 +272,11 @@ Partial Public Class SalesReports3
                 If FechaAnterior > CDate("01/01/1500") Then
                     For j = 0 To 999
                         If Marcas(j) = "X" Then
-                            CadenaFecha = zFormatStr.sFecha(FechaAnterior, zFormatStr.TipoFecha.Corta, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
-                            Cadena = zFormatStr.sDecimal(BasesIva(j), zFormatStr.TipoDecimales.Importe, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                            Cadena1 = zFormatStr.sDecimal(PorcentajesIva(j), zFormatStr.TipoDecimales.Importe, 2, True, False, 4, zFormatStr.TipoAlineado.Derecha)
-                            Cadena2 = zFormatStr.sDecimal(ImportesIva(j), zFormatStr.TipoDecimales.Importe, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                            Cadena3 = zFormatStr.sDecimal(TotalesIva(j), zFormatStr.TipoDecimales.Importe, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                            CadenaFecha = zFormatStr.sFecha(FechaAnterior, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                            Cadena = zFormatStr.sDecimal(BasesIva(j), zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                            Cadena1 = zFormatStr.sDecimal(PorcentajesIva(j), zFormatStr.TipoDecimales.Basico, 2, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                            Cadena2 = zFormatStr.sDecimal(ImportesIva(j), zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                            Cadena3 = zFormatStr.sDecimal(TotalesIva(j), zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                             If Not ImpresaFecha Then
                                 ClsImp.EscribirTexto(CadenaFecha & " " & Cadena & " " & Cadena1 & " " & Cadena2 & " " & Cadena3)
                                 ImpresaFecha = True
@@ -301,9 +301,9 @@ Partial Public Class SalesReports3
                 ' TotalGeneral is reset at the start of each terminal, so it holds only this
                 ' terminal's base plus VAT. Example: 1000.00 + 210.00 = 1210.00.
                 TotalGeneral += BaseTotal + TotalIva
-                Cadena = zFormatStr.sDecimal(BaseTotal, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                Cadena1 = zFormatStr.sDecimal(TotalIva, zFormatStr.TipoDecimales.Importe, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                Cadena2 = zFormatStr.sDecimal(TotalGeneral, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Cadena = zFormatStr.sDecimal(BaseTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Cadena1 = zFormatStr.sDecimal(TotalIva, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = zFormatStr.sDecimal(TotalGeneral, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 ClsImp.EscribirTexto(Traducs.Traducs.Traduc(3777) & "     " & Cadena & " " & Cadena1 & " " & Cadena2)
                 ClsImp.EscribirTexto(VarTrabajo.Ralla)
 
@@ -315,9 +315,9 @@ Partial Public Class SalesReports3
                 ' column is Numerico2 + Numerico3.
                 For Each filaIva As CapaDatosProcesos.DsInformes.IvaRow In azdo.Select("Terminal = " & CStr(Terminales(rb)), "Numerico1")
                     Cadena = zFormatStr.sDecimal(filaIva.Numerico1, zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                    Cadena1 = zFormatStr.sDecimal(filaIva.Numerico2, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                    Cadena2 = zFormatStr.sDecimal(filaIva.Numerico3, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                    Cadena3 = zFormatStr.sDecimal(filaIva.Numerico2 + filaIva.Numerico3, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Cadena1 = zFormatStr.sDecimal(filaIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Cadena2 = zFormatStr.sDecimal(filaIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Cadena3 = zFormatStr.sDecimal(filaIva.Numerico2 + filaIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     ClsImp.EscribirTexto(Cadena & "    " & Cadena1 & "     " & Cadena2 & " " & Cadena3)
                 Next
 
@@ -336,9 +336,9 @@ Partial Public Class SalesReports3
                 ' No sort order is given, so rates print in table order.
                 For Each totIva As CapaDatosProcesos.DsInformes.IvaRow In azdp.Select()
                     Cadena = zFormatStr.sDecimal(totIva.Numerico1, zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                    Cadena1 = zFormatStr.sDecimal(totIva.Numerico2, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                    Cadena2 = zFormatStr.sDecimal(totIva.Numerico3, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                    Cadena3 = zFormatStr.sDecimal(totIva.Numerico2 + totIva.Numerico3, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Cadena1 = zFormatStr.sDecimal(totIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Cadena2 = zFormatStr.sDecimal(totIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Cadena3 = zFormatStr.sDecimal(totIva.Numerico2 + totIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     ClsImp.EscribirTexto(Cadena & "    " & Cadena1 & "     " & Cadena2 & " " & Cadena3)
                 Next
 

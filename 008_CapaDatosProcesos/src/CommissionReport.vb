@@ -84,7 +84,7 @@ Partial Public Class SalesReports3
                     value = zFormatStr.sString(row.Cadena1, 30, zFormatStr.TipoAlineado.Izquierda)
                     printer.EscribirTexto(value)
                     printer.EscribirTexto(work.Ralla)
-                    value = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    value = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                     printer.EscribirTexto(Traducs.Traducs.Traduc(4270) & value)
                     printer.EscribirTexto(Traducs.Traducs.Traduc(3369).ToUpper & "           " & Traducs.Traducs.Traduc(3370).ToUpper & "     " & Traducs.Traducs.Traduc(6592))
                     printer.EscribirTexto(work.Ralla)
@@ -96,15 +96,15 @@ Partial Public Class SalesReports3
                 If (lastCode > 0D And lastCode <> row.Numerico1) AndAlso (lastGroup <> 0D And lastGroup = row.Numerico2) Then
                     printer.EscribirTexto(work.Ralla)
                     line = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                    value = zFormatStr.sDecimal(baseTotal, zFormatStr.TipoDecimales.seis, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    value = zFormatStr.sDecimal(baseTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     printer.EscribirTexto(line & " " & value)
                     line = zFormatStr.sString(Traducs.Traducs.Traduc(6593), 20, zFormatStr.TipoAlineado.Izquierda)
-                    value = zFormatStr.sDecimal(commissionTotal, zFormatStr.TipoDecimales.seis, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    value = zFormatStr.sDecimal(commissionTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     printer.EscribirTexto(line & " " & value)
                     printer.EscribirTexto(work.Ralla)
                     commissionTotal = 0D
                     baseTotal = 0D
-                    value = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    value = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                     printer.EscribirTexto(Traducs.Traducs.Traduc(4270) & value)
                     printer.EscribirTexto(Traducs.Traducs.Traduc(3369).ToUpper & "           " & Traducs.Traducs.Traduc(3370).ToUpper & "     " & Traducs.Traducs.Traduc(6592))
                     printer.EscribirTexto(work.Ralla)
@@ -116,10 +116,10 @@ Partial Public Class SalesReports3
                 If lastGroup <> 0D And lastGroup <> row.Numerico2 Then
                     printer.EscribirTexto(work.Ralla)
                     line = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                    value = zFormatStr.sDecimal(baseTotal, zFormatStr.TipoDecimales.seis, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    value = zFormatStr.sDecimal(baseTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     printer.EscribirTexto(line & " " & value)
                     line = zFormatStr.sString(Traducs.Traducs.Traduc(6593), 20, zFormatStr.TipoAlineado.Izquierda)
-                    value = zFormatStr.sDecimal(commissionTotal, zFormatStr.TipoDecimales.seis, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    value = zFormatStr.sDecimal(commissionTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     printer.EscribirTexto(line & " " & value)
                     printer.EscribirTexto(work.Ralla)
                     commissionTotal = 0D
@@ -130,7 +130,7 @@ Partial Public Class SalesReports3
                     value = zFormatStr.sString(row.Cadena1, 30, zFormatStr.TipoAlineado.Izquierda)
                     printer.EscribirTexto(value)
                     printer.EscribirTexto(work.Ralla)
-                    value = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    value = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                     printer.EscribirTexto(Traducs.Traducs.Traduc(4270) & value)
                     printer.EscribirTexto(Traducs.Traducs.Traduc(3369).ToUpper & "           " & Traducs.Traducs.Traduc(3370).ToUpper & "     " & Traducs.Traducs.Traduc(6592))
                     printer.EscribirTexto(work.Ralla)
@@ -139,9 +139,9 @@ Partial Public Class SalesReports3
                 End If
                 ' Each detail row uses 10 + 1 + 12 + 1 + 12 = 36 columns, which fits inside the
                 ' 56-column minimum width.
-                line = zFormatStr.sFecha(row.Fecha, zFormatStr.TipoFecha.dd_mm_yy, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
-                value = zFormatStr.sDecimal(row.Numerico3, zFormatStr.TipoDecimales.seis, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
-                value2 = zFormatStr.sDecimal(row.Numerico4, zFormatStr.TipoDecimales.seis, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                line = zFormatStr.sFecha(row.Fecha, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                value = zFormatStr.sDecimal(row.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                value2 = zFormatStr.sDecimal(row.Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 printer.EscribirTexto(line & " " & value & " " & value2)
                 ' These are updated only after the break checks, so the checks compare the new row
                 ' with the one printed before it.
@@ -158,10 +158,10 @@ Partial Public Class SalesReports3
             If lastGroup > 0D Then
                 printer.EscribirTexto(work.Ralla)
                 line = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                value = zFormatStr.sDecimal(baseTotal, zFormatStr.TipoDecimales.seis, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                value = zFormatStr.sDecimal(baseTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 printer.EscribirTexto(line & " " & value)
                 line = zFormatStr.sString(Traducs.Traducs.Traduc(6587), 20, zFormatStr.TipoAlineado.Izquierda)
-                value = zFormatStr.sDecimal(commissionTotal, zFormatStr.TipoDecimales.seis, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                value = zFormatStr.sDecimal(commissionTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 printer.EscribirTexto(line & " " & value)
                 commissionTotal = 0D
                 baseTotal = 0D

@@ -104,14 +104,14 @@ Partial Public Class SalesReports3
                 If _Mostrar_Ingredientes = 1 Then
                     ' Mode 1 prints Numerico5 as a whole number and mode 2 prints the text in
                     ' Cadena2. Both fill the RaLin label width.
-                    Cadena = sDecimal(DrGeneral.Numerico5, zFormatStr.TipoDecimales.Cero, 0, True, False, RaLin, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = sDecimal(DrGeneral.Numerico5, zFormatStr.TipoDecimales.Basico, 0, True, False, RaLin, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 If _Mostrar_Ingredientes = 2 Then
                     Cadena = sString(DrGeneral.Cadena2, RaLin, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                Cadena2 = sDecimal(DrGeneral.Numerico2, zFormatStr.TipoDecimales._3, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                Cadena3 = sDecimal(DrGeneral.Numerico3, zFormatStr.TipoDecimales._6, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                Dim Cadena4 = sDecimal(DrGeneral.Numerico4, zFormatStr.TipoDecimales._6, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = sDecimal(DrGeneral.Numerico2, zFormatStr.TipoDecimales.Basico, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                Cadena3 = sDecimal(DrGeneral.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                Dim Cadena4 = sDecimal(DrGeneral.Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                 ImpresionGeneral.EscribirTexto(Cadena & " " & Cadena2 & " " & Cadena3 & " " & Cadena4)
                 ' The totals add the unrounded values, so they can differ in the last decimal from
                 ' the sum of the printed rows.
@@ -123,13 +123,13 @@ Partial Public Class SalesReports3
             ' Each total line is 20 + 1 + 11 = 32 characters, which fits within the 56-character
             ' minimum.
             Cadena = sString(Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = sDecimal(TotalUds, zFormatStr.TipoDecimales._3, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = sDecimal(TotalUds, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             ImpresionGeneral.EscribirTexto(Cadena & " " & Cadena2)
             Cadena = sString(Traduc(5994), 20, zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = sDecimal(TotalBase, zFormatStr.TipoDecimales._6, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = sDecimal(TotalBase, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             ImpresionGeneral.EscribirTexto(Cadena & " " & Cadena2)
             Cadena = sString(Traduc(7120), 20, zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = sDecimal(TotalBeneficio, zFormatStr.TipoDecimales._6, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = sDecimal(TotalBeneficio, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             ImpresionGeneral.EscribirTexto(Cadena & " " & Cadena2)
             ImpresionGeneral.EscribirTexto(VarTrabajo.Ralla)
             ImpresionGeneral.EscribirTexto(" ")

@@ -170,7 +170,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount18Value.Tag = "18"
     Me.Amount18Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount18Value.Value = Nothing
-    Me.Amount18Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount18Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount18Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units18Value
@@ -197,7 +197,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount17Value.Tag = "17"
     Me.Amount17Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount17Value.Value = Nothing
-    Me.Amount17Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount17Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount17Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units17Value
@@ -224,7 +224,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount16Value.Tag = "16"
     Me.Amount16Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount16Value.Value = Nothing
-    Me.Amount16Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount16Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount16Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units16Value
@@ -251,7 +251,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount15Value.Tag = "15"
     Me.Amount15Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount15Value.Value = Nothing
-    Me.Amount15Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount15Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount15Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units15Value
@@ -278,7 +278,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount14Value.Tag = "14"
     Me.Amount14Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount14Value.Value = Nothing
-    Me.Amount14Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount14Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount14Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units14Value
@@ -305,7 +305,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount13Value.Tag = "13"
     Me.Amount13Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount13Value.Value = Nothing
-    Me.Amount13Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount13Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount13Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units13Value
@@ -332,7 +332,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount12Value.Tag = "12"
     Me.Amount12Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount12Value.Value = Nothing
-    Me.Amount12Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount12Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount12Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units12Value
@@ -359,7 +359,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount11Value.Tag = "11"
     Me.Amount11Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount11Value.Value = Nothing
-    Me.Amount11Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount11Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount11Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units11Value
@@ -386,7 +386,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount10Value.Tag = "10"
     Me.Amount10Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount10Value.Value = Nothing
-    Me.Amount10Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount10Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount10Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units10Value
@@ -413,7 +413,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount9Value.Tag = "9"
     Me.Amount9Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount9Value.Value = Nothing
-    Me.Amount9Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount9Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount9Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units9Value
@@ -440,7 +440,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount8Value.Tag = "8"
     Me.Amount8Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount8Value.Value = Nothing
-    Me.Amount8Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount8Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount8Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units8Value
@@ -467,7 +467,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount7Value.Tag = "7"
     Me.Amount7Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount7Value.Value = Nothing
-    Me.Amount7Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount7Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount7Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units7Value
@@ -494,7 +494,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount6Value.Tag = "6"
     Me.Amount6Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount6Value.Value = Nothing
-    Me.Amount6Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount6Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount6Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units6Value
@@ -521,7 +521,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount5Value.Tag = "5"
     Me.Amount5Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount5Value.Value = Nothing
-    Me.Amount5Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount5Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount5Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units5Value
@@ -548,7 +548,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount4Value.Tag = "4"
     Me.Amount4Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount4Value.Value = Nothing
-    Me.Amount4Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount4Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount4Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units4Value
@@ -575,7 +575,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount3Value.Tag = "3"
     Me.Amount3Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount3Value.Value = Nothing
-    Me.Amount3Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount3Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount3Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units3Value
@@ -602,7 +602,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount2Value.Tag = "2"
     Me.Amount2Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount2Value.Value = Nothing
-    Me.Amount2Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount2Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount2Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units2Value
@@ -629,7 +629,7 @@ Partial Class CurrencyBreakdownForm
     Me.Amount1Value.Tag = "1"
     Me.Amount1Value.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.Amount1Value.Value = Nothing
-    Me.Amount1Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.Amount1Value.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.Amount1Value.VerFechaLimite = New Date(CType(0, Long))
     '
     'Units1Value
@@ -912,7 +912,7 @@ Partial Class CurrencyBreakdownForm
     Me.ExitButton.TabIndex = 62
     Me.ExitButton.Text = "Salir"
     Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-    Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SalirSF
+    Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
     '
     'PrintButton
     '
@@ -930,7 +930,7 @@ Partial Class CurrencyBreakdownForm
     Me.PrintButton.TabIndex = 61
     Me.PrintButton.Text = "Imprimir"
     Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-    Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImprimirSF
+    Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imprimir
     '
     'AcceptButton
     '
@@ -948,7 +948,7 @@ Partial Class CurrencyBreakdownForm
     Me.AcceptButton.TabIndex = 60
     Me.AcceptButton.Text = "Aceptar"
     Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-    Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.EnterSF
+    Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
     '
     'ClearButton
     '
@@ -966,7 +966,7 @@ Partial Class CurrencyBreakdownForm
     Me.ClearButton.TabIndex = 59
     Me.ClearButton.Text = "Limpiar Pantalla"
     Me.ClearButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-    Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImprimirSF
+    Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imprimir
     '
     'TotalPanel
     '
@@ -991,7 +991,7 @@ Partial Class CurrencyBreakdownForm
     Me.TotalAmountValue.TabIndex = 101
     Me.TotalAmountValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
     Me.TotalAmountValue.Value = Nothing
-    Me.TotalAmountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.SeisDecimales
+    Me.TotalAmountValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
     Me.TotalAmountValue.VerFechaLimite = New Date(CType(0, Long))
     '
     'TotalDesgloseCaption
@@ -1023,9 +1023,9 @@ Partial Class CurrencyBreakdownForm
     Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
     Me.Calculator.ColorTexto = System.Drawing.Color.Empty
     Me.Calculator.EnabledTeclas = True
-    Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.TecladoNumerico
+    Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
     Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-    Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.RectanguloRedondeado
+    Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
     Me.Calculator.LabCal = ""
     Me.Calculator.Location = New System.Drawing.Point(6, 302)
     Me.Calculator.MargenDer = 3

@@ -404,7 +404,7 @@ Partial Public Class CurrencyBreakdownForm
     printer.EscribirTexto(Traduc(11386))
 
     ' Traduc(7033) is printed as it comes, directly followed by the date centred in 10 characters.
-    printer.EscribirTexto(Traduc(7033) + zFormatStr.sFecha(CountDate, zFormatStr.TipoFecha.FechaHoNu1, Nothing, 10, zFormatStr.TipoAlineado.Centro))
+    printer.EscribirTexto(Traduc(7033) + zFormatStr.sFecha(CountDate, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Centro))
 
     printer.EscribirTexto(Traduc(11393) + CashRegisterNumber)
     printer.EscribirTexto(Traduc(11395) + OperatorName)
@@ -425,8 +425,8 @@ Partial Public Class CurrencyBreakdownForm
     ' to all eighteen blocks.
     If Description1Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description1Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units1Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
-      amountText = zFormatStr.sDecimal(Amount1Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units1Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount1Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units1Value.ValueDecimal
       totalAmount += Amount1Value.ValueDecimal
       tex = descText + " " + unitsText + " " + amountText
@@ -435,8 +435,8 @@ Partial Public Class CurrencyBreakdownForm
 
     If Description2Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description2Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units2Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
-      amountText = zFormatStr.sDecimal(Amount2Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units2Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount2Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units2Value.ValueDecimal
       totalAmount += Amount2Value.ValueDecimal
       tex = descText + " " + unitsText + " " + amountText
@@ -445,8 +445,8 @@ Partial Public Class CurrencyBreakdownForm
 
     If Description3Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description3Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units3Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
-      amountText = zFormatStr.sDecimal(Amount3Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units3Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount3Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units3Value.ValueDecimal
       totalAmount += Amount3Value.ValueDecimal
       tex = descText + " " + unitsText + " " + amountText
@@ -455,8 +455,8 @@ Partial Public Class CurrencyBreakdownForm
 
     If Description4Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description4Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units4Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
-      amountText = zFormatStr.sDecimal(Amount4Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units4Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount4Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units4Value.ValueDecimal
       totalAmount += Amount4Value.ValueDecimal
       tex = descText + " " + unitsText + " " + amountText
@@ -465,40 +465,40 @@ Partial Public Class CurrencyBreakdownForm
 
     If Description5Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description5Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units5Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units5Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units5Value.ValueDecimal
       totalAmount += Amount5Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount5Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount5Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description6Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description6Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units6Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units6Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units6Value.ValueDecimal
       totalAmount += Amount6Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount6Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount6Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description7Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description7Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units7Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units7Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units7Value.ValueDecimal
       totalAmount += Amount7Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount7Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount7Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description8Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description8Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units8Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units8Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units8Value.ValueDecimal
       totalAmount += Amount8Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount8Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount8Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
@@ -506,100 +506,100 @@ Partial Public Class CurrencyBreakdownForm
 
     If Description9Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description9Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units9Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units9Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units9Value.ValueDecimal
       totalAmount += Amount9Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount9Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount9Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description10Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description10Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units10Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units10Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units10Value.ValueDecimal
       totalAmount += Amount10Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount10Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount10Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description11Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description11Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units11Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units11Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units11Value.ValueDecimal
       totalAmount += Amount11Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount11Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount11Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description12Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description12Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units12Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units12Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units12Value.ValueDecimal
       totalAmount += Amount12Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount12Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount12Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description13Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description13Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units13Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units13Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units13Value.ValueDecimal
       totalAmount += Amount13Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount13Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount13Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description14Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description14Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units14Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units14Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units14Value.ValueDecimal
       totalAmount += Amount14Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount14Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount14Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description15Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description15Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units15Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units15Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units15Value.ValueDecimal
       totalAmount += Amount15Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount15Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount15Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description16Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description16Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units16Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units16Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units16Value.ValueDecimal
       totalAmount += Amount16Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount16Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount16Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description17Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description17Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units17Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units17Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units17Value.ValueDecimal
       totalAmount += Amount17Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount17Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount17Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
 
     If Description18Label.Text.Trim <> "" Then
       descText = zFormatStr.sString(Description18Label.Text.Trim, 21, zFormatStr.TipoAlineado.Izquierda)
-      unitsText = zFormatStr.sDecimal(Units18Value.ValueDecimal, zFormatStr.TipoDecimales.Cero, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
+      unitsText = zFormatStr.sDecimal(Units18Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, -1, False, False, 5, zFormatStr.TipoAlineado.Derecha)
       totalUnits += Units18Value.ValueDecimal
       totalAmount += Amount18Value.ValueDecimal
-      amountText = zFormatStr.sDecimal(Amount18Value.ValueDecimal, zFormatStr.TipoDecimales.SeisDecimales, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
+      amountText = zFormatStr.sDecimal(Amount18Value.ValueDecimal, zFormatStr.TipoDecimales.Basico, 2, False, False, 12, zFormatStr.TipoAlineado.Derecha)
       tex = descText + " " + unitsText + " " + amountText
       printer.EscribirTexto(tex)
     End If
@@ -609,8 +609,8 @@ Partial Public Class CurrencyBreakdownForm
     ' These totals cover only the printed rows, so they can differ from TotalAmountValue on
     ' screen. For example, with slot 1 showing 3 units at 6.00, a blank-named slot 2 showing 2
     ' units at 4.00, and a stored total of 10.00, the ticket shows 3 units and 6.00.
-    Dim totalUnitsText As String = zFormatStr.sDecimal(totalUnits, zFormatStr.TipoDecimales.Cero, -1, True, False, 15, zFormatStr.TipoAlineado.Derecha)
-    Dim totalAmountText As String = zFormatStr.sDecimal(totalAmount, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 15, zFormatStr.TipoAlineado.Derecha)
+    Dim totalUnitsText As String = zFormatStr.sDecimal(totalUnits, zFormatStr.TipoDecimales.Basico, -1, True, False, 15, zFormatStr.TipoAlineado.Derecha)
+    Dim totalAmountText As String = zFormatStr.sDecimal(totalAmount, zFormatStr.TipoDecimales.Basico, 2, True, False, 15, zFormatStr.TipoAlineado.Derecha)
 
     printer.EscribirTexto(Traduc(11396) + totalUnitsText)
     printer.EscribirTexto(Traduc(11397) + totalAmountText)

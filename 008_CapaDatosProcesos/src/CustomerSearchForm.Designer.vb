@@ -69,9 +69,9 @@ Partial Class CustomerSearchForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Bajar
+        Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.DownButton.Image = Nothing
         Me.DownButton.Location = New System.Drawing.Point(962, 396)
         Me.DownButton.Name = "Bajar"
@@ -80,7 +80,7 @@ Partial Class CustomerSearchForm
         Me.DownButton.TabIndex = 74
         Me.DownButton.Text = Nothing
         Me.DownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.DownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'UpButton
         '
@@ -88,9 +88,9 @@ Partial Class CustomerSearchForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir
+        Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.UpButton.Image = Nothing
         Me.UpButton.Location = New System.Drawing.Point(962, 6)
         Me.UpButton.Name = "Subir"
@@ -99,7 +99,7 @@ Partial Class CustomerSearchForm
         Me.UpButton.TabIndex = 73
         Me.UpButton.Text = Nothing
         Me.UpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.UpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'Keyboard
         '
@@ -207,7 +207,7 @@ Partial Class CustomerSearchForm
         Me.ModifyClientButton.ConHover = True
         Me.ModifyClientButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ModifyClientButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ModifyClientButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sello
+        Me.ModifyClientButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.ModifyClientButton.Image = Nothing
         Me.ModifyClientButton.Location = New System.Drawing.Point(54, 101)
         Me.ModifyClientButton.Name = "ModifCliente"
@@ -216,7 +216,7 @@ Partial Class CustomerSearchForm
         Me.ModifyClientButton.TabIndex = 83
         Me.ModifyClientButton.Text = "Modif. Datos Cliente"
         Me.ModifyClientButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ModifyClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Sello
+        Me.ModifyClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelButton
         '
@@ -225,7 +225,7 @@ Partial Class CustomerSearchForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Izquierda
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(54, 189)
         Me.CancelButton.Name = "Cancelar"
@@ -234,7 +234,7 @@ Partial Class CustomerSearchForm
         Me.CancelButton.TabIndex = 82
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Izquierda
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'NewClientButton
         '
@@ -243,7 +243,7 @@ Partial Class CustomerSearchForm
         Me.NewClientButton.ConHover = True
         Me.NewClientButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NewClientButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NewClientButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sello
+        Me.NewClientButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.NewClientButton.Image = Nothing
         Me.NewClientButton.Location = New System.Drawing.Point(54, 57)
         Me.NewClientButton.Name = "ClienteNuevo"
@@ -252,7 +252,7 @@ Partial Class CustomerSearchForm
         Me.NewClientButton.TabIndex = 81
         Me.NewClientButton.Text = "Nuevo Cliente"
         Me.NewClientButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NewClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Sello
+        Me.NewClientButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'AcceptButton
         '
@@ -261,7 +261,7 @@ Partial Class CustomerSearchForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sello
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(54, 13)
         Me.AcceptButton.Name = "Aceptar"
@@ -270,7 +270,7 @@ Partial Class CustomerSearchForm
         Me.AcceptButton.TabIndex = 80
         Me.AcceptButton.Text = "Seleccionar Cliente"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Sello
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ResultsGrid
         '
@@ -318,7 +318,7 @@ Partial Class CustomerSearchForm
         Me.LeftButton.BackColor = System.Drawing.Color.Transparent
         Me.LeftButton.ConHover = True
         Me.LeftButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.LeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.LeftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Izquierda
         Me.LeftButton.Image = Nothing
@@ -329,7 +329,7 @@ Partial Class CustomerSearchForm
         Me.LeftButton.TabIndex = 83
         Me.LeftButton.Text = Nothing
         Me.LeftButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LeftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Izquierda
+        Me.LeftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'RightButton
         '
@@ -337,7 +337,7 @@ Partial Class CustomerSearchForm
         Me.RightButton.BackColor = System.Drawing.Color.Transparent
         Me.RightButton.ConHover = True
         Me.RightButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Light
+        Me.RightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.RightButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Derecha
         Me.RightButton.Image = Nothing
@@ -348,7 +348,7 @@ Partial Class CustomerSearchForm
         Me.RightButton.TabIndex = 84
         Me.RightButton.Text = Nothing
         Me.RightButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RightButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Derecha
+        Me.RightButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'GridPanel
         '

@@ -126,7 +126,7 @@ Partial Class CustomerSearchForm2
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold)
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Nueva
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(13, 30)
         Me.AcceptButton.Margin = New System.Windows.Forms.Padding(4)
@@ -231,7 +231,7 @@ Partial Class CustomerSearchForm2
         Me.ScrollDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollDownButton.ConHover = True
         Me.ScrollDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.LongitudMinima
+        Me.ScrollDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ScrollDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.ScrollDownButton.Image = Nothing
@@ -248,7 +248,7 @@ Partial Class CustomerSearchForm2
         Me.ScrollUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ScrollUpButton.ConHover = True
         Me.ScrollUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.LongitudMinima
+        Me.ScrollUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ScrollUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ScrollUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.ScrollUpButton.Image = Nothing

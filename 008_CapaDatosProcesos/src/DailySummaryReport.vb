@@ -68,7 +68,7 @@ Partial Public Class SalesReports3
                 Dim Lista As String
                 Lista = ""
                 ' In group mode the terminal range parameters are passed as the group range.
-                Lista = GroupFilterBuilder.ListaGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Lista = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If Lista.Trim = "()" Then
                     Lista = " (Terminal = 0) "
                 End If
@@ -310,7 +310,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'G'" Then
                 Dim Lista As String
                 Lista = ""
-                Lista = GroupFilterBuilder.ListaGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Lista = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If Lista.Trim = "()" Then
                     Lista = " (Terminal = 0) "
                 End If

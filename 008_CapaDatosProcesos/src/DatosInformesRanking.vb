@@ -247,7 +247,7 @@ Public Class PluTyCListing
 
 
         ' One Dinero instance is reused for every delivery row through Asignar.
-        Dinero = New zClsDinero(zDecimales.TipoRedondeo.RedondeoTerminal)
+        Dinero = New zClsDinero(zDecimales.TipoRedondeo.VentasParaTotal)
 
 
         For Each Dr As DataRow In dtsCompras2.Select()

@@ -55,7 +55,7 @@ Partial Public Class SalesReports3
             Dim filtroGrupos As String
             If ParametroSQL("OpcionListar") = "'G'" Then
                 filtroGrupos = ""
-                filtroGrupos = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "dbo.Documentos_Cabecera.")
+                filtroGrupos = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "dbo.Documentos_Cabecera.")
                 ' An empty group selection produces "()". It is replaced for the same reason as
                 ' the terminal list.
                 If filtroGrupos.Trim = "()" Then filtroGrupos = " (Documentos_Cabecera.Terminal = 0) "

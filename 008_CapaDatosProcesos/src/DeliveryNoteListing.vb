@@ -112,9 +112,9 @@ Partial Public Class SalesReports3
                         InforImp.EscribirTexto(" ")
                         ' The three subtotal lines hold the sum of note totals, the sum of
                         ' payments and the sum of differences, in that order.
-                        LineaL = zFormatStr.sDecimal(Total_Fac_l, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        LineaC = zFormatStr.sDecimal(Total_Fac_b, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        LineaB = zFormatStr.sDecimal(Total_Fac_c, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        LineaL = zFormatStr.sDecimal(Total_Fac_l, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        LineaC = zFormatStr.sDecimal(Total_Fac_b, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        LineaB = zFormatStr.sDecimal(Total_Fac_c, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
                         Total_l = Total_l + Total_Fac_l
                         Total_b = Total_b + Total_Fac_b
                         Total_c = Total_c + Total_Fac_c
@@ -151,10 +151,10 @@ Partial Public Class SalesReports3
                     Dc = Total_Imp_Fac - T
 
                     LineaL = zFormatStr.sString(wNum_Factura, 18, zFormatStr.TipoAlineado.Izquierda)
-                    LineaC = zFormatStr.sFecha(Fecha_Factura, zFormatStr.TipoFecha.etFechaTxtCorta, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
-                    LineaB = zFormatStr.sDecimal(Total_Imp_Fac, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                    Tit_L = zFormatStr.sDecimal(T, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                    Tit_C = zFormatStr.sDecimal(Dc, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    LineaC = zFormatStr.sFecha(Fecha_Factura, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                    LineaB = zFormatStr.sDecimal(Total_Imp_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    Tit_L = zFormatStr.sDecimal(T, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    Tit_C = zFormatStr.sDecimal(Dc, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
                     InforImp.EscribirTexto(LineaL & " " & LineaC & " " & LineaB & " " & Tit_L & " " & Tit_C)
 
                     Total_Fac_l = Total_Fac_l + Total_Imp_Fac
@@ -186,10 +186,10 @@ Partial Public Class SalesReports3
                 Dc = Total_Imp_Fac - T
 
                 LineaL = zFormatStr.sString(wNum_Factura, 18, zFormatStr.TipoAlineado.Izquierda)
-                LineaC = zFormatStr.sFecha(Fecha_Factura, zFormatStr.TipoFecha.etFechaTxtCorta, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
-                LineaB = zFormatStr.sDecimal(Total_Imp_Fac, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                Tit_L = zFormatStr.sDecimal(T, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                Tit_C = zFormatStr.sDecimal(Dc, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                LineaC = zFormatStr.sFecha(Fecha_Factura, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                LineaB = zFormatStr.sDecimal(Total_Imp_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                Tit_L = zFormatStr.sDecimal(T, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                Tit_C = zFormatStr.sDecimal(Dc, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
                 InforImp.EscribirTexto(LineaL & " " & LineaC & " " & LineaB & " " & Tit_L & " " & Tit_C)
 
                 Total_Fac_l = Total_Fac_l + Total_Imp_Fac
@@ -201,9 +201,9 @@ Partial Public Class SalesReports3
             ' Zero in Dl means no client block was opened, so an empty listing prints no subtotal.
             If Dl <> 0 Then
                 InforImp.EscribirTexto(" ")
-                LineaL = zFormatStr.sDecimal(Total_Fac_l, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                LineaC = zFormatStr.sDecimal(Total_Fac_b, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                LineaB = zFormatStr.sDecimal(Total_Fac_c, zFormatStr.TipoDecimales._2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                LineaL = zFormatStr.sDecimal(Total_Fac_l, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                LineaC = zFormatStr.sDecimal(Total_Fac_b, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                LineaB = zFormatStr.sDecimal(Total_Fac_c, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
                 Total_l = Total_l + Total_Fac_l
                 Total_b = Total_b + Total_Fac_b
                 Total_c = Total_c + Total_Fac_c
@@ -231,14 +231,14 @@ Partial Public Class SalesReports3
             ' The payment methods are listed in order of Numerico1, which is printed as a
             ' two-character code.
             For Each wfp In azij.Select("", "Numerico1")
-                LineaL = zFormatStr.sDecimal(wfp.Numerico1, zFormatStr.TipoDecimales._0, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                LineaL = zFormatStr.sDecimal(wfp.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                 LineaC = zFormatStr.sString(wfp.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
-                LineaB = zFormatStr.sDecimal(wfp.Numerico2, zFormatStr.TipoDecimales._2, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                LineaB = zFormatStr.sDecimal(wfp.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 InforImp.EscribirTexto(LineaL & " " & LineaC & " " & LineaB)
                 T = T + wfp.Numerico2
             Next
             InforImp.EscribirTexto(" ")
-            Tit_C = zFormatStr.sDecimal(T, zFormatStr.TipoDecimales._2, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+            Tit_C = zFormatStr.sDecimal(T, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
             InforImp.EscribirTexto("TOTAL" & Space(19) & Tit_C)
             InforImp.EscribirTexto(Var.Ralla)
 

@@ -71,7 +71,7 @@ Partial Class DenominationBreakdownForm
         Me.ExitButton.TabIndex = 181
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Basico
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BackgroundPanel
         '
@@ -197,7 +197,7 @@ Partial Class DenominationBreakdownForm
         Me.AcceptButton.TabIndex = 206
         Me.AcceptButton.Text = "ACEPTAR"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Basico
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CorrectButton
         '
@@ -216,7 +216,7 @@ Partial Class DenominationBreakdownForm
         Me.CorrectButton.TabIndex = 207
         Me.CorrectButton.Text = "CORREGIR"
         Me.CorrectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CorrectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Basico
+        Me.CorrectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DenominationBreakdownForm
         '

@@ -274,8 +274,8 @@ Partial Class SalesReports
             Dim tmpTermFin As String = TerminalMaintenanceValidator.GetTerminalName(ParametroDec("TerminalFinal"))
             Dim tmpSalonIni As String = SalonLookup.GetSalonName(ParametroDec("SalonInicial"))
             Dim tmpSalonFin As String = SalonLookup.GetSalonName(ParametroDec("SalonFinal"))
-            Dim tmpDeparIni As String = DepartmentLookup.GetDepartmentName(ParametroDec("DeparInicial"), True)
-            Dim tmpDeparFin As String = DepartmentLookup.GetDepartmentName(ParametroDec("DeparFinal"), True)
+            Dim tmpDeparIni As String = DepartmentLookup.ObtenerDescripcion(ParametroDec("DeparInicial"), True)
+            Dim tmpDeparFin As String = DepartmentLookup.ObtenerDescripcion(ParametroDec("DeparFinal"), True)
 
             AsignarParametro("DescTermIni", tmpTermIni, True)
             AsignarParametro("DescTermFin", tmpTermFin, True)

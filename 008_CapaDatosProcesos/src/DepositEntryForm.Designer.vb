@@ -229,7 +229,7 @@ Partial Class DepositEntryForm
         Me.DepositAmountLabel.TabIndex = 59
         Me.DepositAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.DepositAmountLabel.Value = Nothing
-        Me.DepositAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Decimales2
+        Me.DepositAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DepositAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'AmountCaptionLabel
@@ -259,7 +259,7 @@ Partial Class DepositEntryForm
         Me.DrawerButton.TabIndex = 64
         Me.DrawerButton.Text = "Cajón"
         Me.DrawerButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DrawerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Naranja
+        Me.DrawerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AcceptButton
         '
@@ -277,7 +277,7 @@ Partial Class DepositEntryForm
         Me.AcceptButton.TabIndex = 62
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Verde
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ExitButton
         '
@@ -295,7 +295,7 @@ Partial Class DepositEntryForm
         Me.ExitButton.TabIndex = 61
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Verde_Oscuro
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'ButtonPanel
         '

@@ -110,11 +110,11 @@ Partial Public Class SalesReports3
                         ' The fixed widths 18 + 7 + 6 + 9 + 1 + 2, plus five separating spaces,
                         ' make a 48-character line.
                         campo1 = zFormatStr.sString(cabecera.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
-                        campo2 = zFormatStr.sDecimal(baseDoc, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        campo3 = zFormatStr.sDecimal(ivaDoc, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                        campo4 = zFormatStr.sDecimal(totalDoc, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                        campo5 = zFormatStr.sDecimal(cabecera.Num_Impresiones, zFormatStr.TipoDecimales.Dec_0, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
-                        campo6 = zFormatStr.sDecimal(cabecera.Primera_FormaPago, zFormatStr.TipoDecimales.Dec_0, 0, True, False, 2, zFormatStr.TipoAlineado.Derecha)
+                        campo2 = zFormatStr.sDecimal(baseDoc, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        campo3 = zFormatStr.sDecimal(ivaDoc, zFormatStr.TipoDecimales.Basico, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                        campo4 = zFormatStr.sDecimal(totalDoc, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                        campo5 = zFormatStr.sDecimal(cabecera.Num_Impresiones, zFormatStr.TipoDecimales.Basico, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
+                        campo6 = zFormatStr.sDecimal(cabecera.Primera_FormaPago, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Derecha)
                         ig.EscribirTexto(campo1 & " " & campo2 & " " & campo3 & " " & campo4 & " " & campo5 & " " & campo6)
                         totalBase += baseDoc
                         totalIva += ivaDoc
@@ -122,9 +122,9 @@ Partial Public Class SalesReports3
                     End If
                 Next
                 ig.EscribirTexto(vt.Ralla)
-                campo1 = zFormatStr.sDecimal(totalBase, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                campo2 = zFormatStr.sDecimal(totalIva, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                campo3 = zFormatStr.sDecimal(totalGeneral, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                campo1 = zFormatStr.sDecimal(totalBase, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                campo2 = zFormatStr.sDecimal(totalIva, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                campo3 = zFormatStr.sDecimal(totalGeneral, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 ig.EscribirTexto(Traducs.Traducs.Traduc(3777) & campo1 & " " & campo2 & " " & campo3)
                 ig.EscribirTexto(vt.Ralla)
                 campo1 = zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreMoneda, vt.Ancho, zFormatStr.TipoAlineado.Centro)
@@ -135,9 +135,9 @@ Partial Public Class SalesReports3
                     ' Only summary rows tagged with this block's terminal are printed, and the
                     ' payment rows below follow the same rule.
                     If filaIva.Terminal = terminales(indice) Then
-                        campo1 = zFormatStr.sDecimal(filaIva.Numerico1, zFormatStr.TipoDecimales.Dec_2, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                        campo2 = zFormatStr.sDecimal(filaIva.Numerico2, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                        campo3 = zFormatStr.sDecimal(filaIva.Numerico3, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        campo1 = zFormatStr.sDecimal(filaIva.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+                        campo2 = zFormatStr.sDecimal(filaIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        campo3 = zFormatStr.sDecimal(filaIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         ig.EscribirTexto(campo1 & "    " & campo2 & "     " & campo3)
                     End If
                 Next
@@ -152,18 +152,18 @@ Partial Public Class SalesReports3
                 totalImporteFp = 0
                 For Each filaFp As DsInformes.FpRow In TablaFormasPago
                     If filaFp.Terminal = terminales(indice) Then
-                        campo1 = zFormatStr.sDecimal(filaFp.Numerico1, zFormatStr.TipoDecimales.Dec_0, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        campo1 = zFormatStr.sDecimal(filaFp.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         campo2 = zFormatStr.sString(filaFp.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
-                        campo3 = zFormatStr.sDecimal(filaFp.NumericoInt1, zFormatStr.TipoDecimales.Dec_0, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
-                        campo4 = zFormatStr.sDecimal(filaFp.Numerico2, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        campo3 = zFormatStr.sDecimal(filaFp.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                        campo4 = zFormatStr.sDecimal(filaFp.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         ig.EscribirTexto(campo1 & " " & campo2 & " " & campo3 & " " & campo4)
                         totalCantidadFp += filaFp.NumericoInt1
                         totalImporteFp += filaFp.Numerico2
                     End If
                 Next
                 ig.EscribirTexto(" ")
-                campo1 = zFormatStr.sDecimal(totalCantidadFp, zFormatStr.TipoDecimales.Dec_0, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
-                campo2 = zFormatStr.sDecimal(totalImporteFp, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                campo1 = zFormatStr.sDecimal(totalCantidadFp, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                campo2 = zFormatStr.sDecimal(totalImporteFp, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 ' "TOTAL " (6), 17 spaces and 1 separator make 24 characters. That equals the
                 ' 2-character code, the 20-character description and their two spaces, so the
                 ' totals line up under the count and amount columns.

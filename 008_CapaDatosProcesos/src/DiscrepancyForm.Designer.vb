@@ -87,7 +87,7 @@ Partial Class DiscrepancyForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.logout
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(755, 12)
         Me.ExitButton.Name = "BtnAceptar"
@@ -96,7 +96,7 @@ Partial Class DiscrepancyForm
         Me.ExitButton.TabIndex = 181
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Iconomorado
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'BackgroundPanel
         '
@@ -129,7 +129,7 @@ Partial Class DiscrepancyForm
         Me.FixDiscrepanciesButton.ConHover = True
         Me.FixDiscrepanciesButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.FixDiscrepanciesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FixDiscrepanciesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Pass
+        Me.FixDiscrepanciesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Pasar
         Me.FixDiscrepanciesButton.Image = Nothing
         Me.FixDiscrepanciesButton.Location = New System.Drawing.Point(280, 12)
         Me.FixDiscrepanciesButton.Name = "BtnCorregirDiscrepancias"
@@ -138,7 +138,7 @@ Partial Class DiscrepancyForm
         Me.FixDiscrepanciesButton.TabIndex = 205
         Me.FixDiscrepanciesButton.Text = "CORREGIR DISCREPANCIA"
         Me.FixDiscrepanciesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FixDiscrepanciesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconoOscuro
+        Me.FixDiscrepanciesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'InitializeDrawerButton
         '
@@ -149,7 +149,7 @@ Partial Class DiscrepancyForm
         Me.InitializeDrawerButton.ConHover = True
         Me.InitializeDrawerButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.InitializeDrawerButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.InitializeDrawerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Pass
+        Me.InitializeDrawerButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Pasar
         Me.InitializeDrawerButton.Image = Nothing
         Me.InitializeDrawerButton.Location = New System.Drawing.Point(15, 12)
         Me.InitializeDrawerButton.Name = "BtnInicializarCajon"
@@ -158,7 +158,7 @@ Partial Class DiscrepancyForm
         Me.InitializeDrawerButton.TabIndex = 206
         Me.InitializeDrawerButton.Text = "INICIALIZAR CAJÓN"
         Me.InitializeDrawerButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InitializeDrawerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconoOscuro
+        Me.InitializeDrawerButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TotalDiscrepanciesLabel
         '

@@ -65,10 +65,10 @@ Partial Class DocumentSearchForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.ApagadoNormal
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.equals_iphone_com
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.CircularERedonda
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(539, 12)
         Me.Calculator.MargenDer = 8
@@ -225,7 +225,7 @@ Partial Class DocumentSearchForm
         Me.ClearButton.TabIndex = 57
         Me.ClearButton.Text = "Borrar"
         Me.ClearButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Update
+        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -235,7 +235,7 @@ Partial Class DocumentSearchForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Canelar
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(51, 13)
         Me.CancelButton.Name = "BtnCancelar"

@@ -90,9 +90,9 @@ Partial Class DocumentSearchForm2
         Me.MoveDownButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveDownButton.ConHover = True
         Me.MoveDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Celeste
+        Me.MoveDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
         Me.MoveDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.RojoBajar
+        Me.MoveDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.MoveDownButton.Image = Nothing
         Me.MoveDownButton.Location = New System.Drawing.Point(3, 223)
         Me.MoveDownButton.Name = "Bajar"
@@ -101,7 +101,7 @@ Partial Class DocumentSearchForm2
         Me.MoveDownButton.TabIndex = 85
         Me.MoveDownButton.Text = Nothing
         Me.MoveDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Bajar
+        Me.MoveDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'MoveUpButton
         '
@@ -109,9 +109,9 @@ Partial Class DocumentSearchForm2
         Me.MoveUpButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveUpButton.ConHover = True
         Me.MoveUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Celeste
+        Me.MoveUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
         Me.MoveUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.RojoSubir
+        Me.MoveUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.MoveUpButton.Image = Nothing
         Me.MoveUpButton.Location = New System.Drawing.Point(3, 3)
         Me.MoveUpButton.Name = "Subir"
@@ -120,7 +120,7 @@ Partial Class DocumentSearchForm2
         Me.MoveUpButton.TabIndex = 84
         Me.MoveUpButton.Text = Nothing
         Me.MoveUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir
+        Me.MoveUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'GridPanel
         '
@@ -409,7 +409,7 @@ Partial Class DocumentSearchForm2
         Me.TotalLabel.TabIndex = 130
         Me.TotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.TotalLabel.Value = Nothing
-        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.TotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'TotalCaptionLabel
@@ -715,9 +715,9 @@ Partial Class DocumentSearchForm2
         Me.RightButton.BackColor = System.Drawing.Color.Transparent
         Me.RightButton.ConHover = True
         Me.RightButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Celeste
+        Me.RightButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
         Me.RightButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.RojoDerecha
+        Me.RightButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.RightButton.Image = Nothing
         Me.RightButton.Location = New System.Drawing.Point(3, 150)
         Me.RightButton.Name = "Derecha"
@@ -726,7 +726,7 @@ Partial Class DocumentSearchForm2
         Me.RightButton.TabIndex = 87
         Me.RightButton.Text = Nothing
         Me.RightButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RightButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Derecha
+        Me.RightButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'LeftButton
         '
@@ -734,9 +734,9 @@ Partial Class DocumentSearchForm2
         Me.LeftButton.BackColor = System.Drawing.Color.Transparent
         Me.LeftButton.ConHover = True
         Me.LeftButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Celeste
+        Me.LeftButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Azul
         Me.LeftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.RojoIzquierda
+        Me.LeftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.LeftButton.Image = Nothing
         Me.LeftButton.Location = New System.Drawing.Point(3, 76)
         Me.LeftButton.Name = "Izquierda"
@@ -745,7 +745,7 @@ Partial Class DocumentSearchForm2
         Me.LeftButton.TabIndex = 86
         Me.LeftButton.Text = Nothing
         Me.LeftButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LeftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Izquierda
+        Me.LeftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'DocumentSearchForm2
         '

@@ -1261,7 +1261,7 @@ Partial Public Class DocumentoVenta
 
                 Lin(2).Rows.Add(IDoc)
 
-                ObtenerSuplementoPorLinea(CDoc, LCom.Linea, IDoc.Linea, MCom.Linea, ModTiposTpv.TiposDesgloseComandas.Desglose_Principal, Sup_Necesario_PMC, Sup_Necesario_UPC)
+                ObtenerSuplementoPorLinea(CDoc, LCom.Linea, IDoc.Linea, MCom.Linea, ModTiposTpv.TiposDesgloseComandas.Menu, Sup_Necesario_PMC, Sup_Necesario_UPC)
             Next
 
             ' Sorting by Mitad then Linea fixes the order in which fast-food rows receive their
@@ -1297,7 +1297,7 @@ Partial Public Class DocumentoVenta
                 Lin(3).Rows.Add(MDoc)
             Next
 
-            ObtenerSuplementoPorLinea(CDoc, LCom.Linea, 0, 0, ModTiposTpv.TiposDesgloseComandas.Desglose_Principal, Sup_Necesario_PMC, Sup_Necesario_UPC)
+            ObtenerSuplementoPorLinea(CDoc, LCom.Linea, 0, 0, ModTiposTpv.TiposDesgloseComandas.Menu, Sup_Necesario_PMC, Sup_Necesario_UPC)
 
             For Each S As DataRow In Comanda.Lin(6).Select("Linea_Comanda = '" & LCom.Linea & "'")
                 Dim TCom As DsComandas.Comandas_TratamientosRow = DirectCast(S, DsComandas.Comandas_TratamientosRow)
@@ -1373,7 +1373,7 @@ Partial Public Class DocumentoVenta
 
                 End With
                 Lin(7).Rows.Add(PDoc)
-                ObtenerSuplementoPorLinea(CDoc, LCom.Linea, PDoc.Linea, PCom.Linea, ModTiposTpv.TiposDesgloseComandas.Desglose_Pack, Sup_Necesario_PMC, Sup_Necesario_UPC)
+                ObtenerSuplementoPorLinea(CDoc, LCom.Linea, PDoc.Linea, PCom.Linea, ModTiposTpv.TiposDesgloseComandas.Pack, Sup_Necesario_PMC, Sup_Necesario_UPC)
             Next
 
             ' Actualización de los valores PMC y UPC con el incremento de coste debido al Suplemento
@@ -1468,7 +1468,7 @@ Partial Public Class DocumentoVenta
             Datos.Documentos_Fastfood.Merge(Lin(3))
             Datos.Documentos_Suplementos.Merge(Lin(4))
 
-            If AppState.AppSettings.Activar_NumerosDeSerie Or AppState.AppSettings.Activar_Trazabilidad Then
+            If AppState.GeneralParams.Activar_NumerosDeSerie Or AppState.GeneralParams.Activar_Trazabilidad Then
                 For Each R As DataRow In Lin(6).Select()
                     Dim Lote As DsDocumentos.Documentos_LotesNSerieRow = DirectCast(R, DsDocumentos.Documentos_LotesNSerieRow)
                     ' A row with an empty N_Serie prints as a lot. Any other row prints as a
@@ -1550,7 +1550,7 @@ Partial Public Class DocumentoVenta
             ' With unified customers the *_SDO note columns are copied into Cliente_SDO_*.
             ' Otherwise an order of Origen_Comanda 2 copies the other way. Null source values are
             ' skipped in both cases.
-            If AppState.AppSettings.UnificarClientesSDO Then
+            If AppState.GeneralParams.UnificarClientesSDO Then
                 If Not Aux.IsCliente_Nota_Ultimo_Pedido1_SDONull() Then
                     Aux.Cliente_SDO_Nota_Ultimo_Pedido1 = Aux.Cliente_Nota_Ultimo_Pedido1_SDO
                 End If

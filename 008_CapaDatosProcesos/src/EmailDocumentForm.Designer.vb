@@ -71,7 +71,7 @@ Partial Class EmailDocumentForm
         Me.SendButton.ConHover = True
         Me.SendButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SendButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SendButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aprobar
+        Me.SendButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.SendButton.Image = Nothing
         Me.SendButton.Location = New System.Drawing.Point(559, 37)
         Me.SendButton.Name = "BotonNaranjaEnviar"

@@ -56,10 +56,10 @@ Partial Class EmployeeCodeRequestForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Gradiente
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Tradicional
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Normal
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(56, 60)
         Me.Calculator.MargenDer = 3
@@ -86,7 +86,7 @@ Partial Class EmployeeCodeRequestForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.flecha_derecha
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(174, 15)
         Me.AcceptButton.Name = "Seleccionar"
@@ -95,7 +95,7 @@ Partial Class EmployeeCodeRequestForm
         Me.AcceptButton.TabIndex = 1
         Me.AcceptButton.Text = "ACEPTAR"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.clasico
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaDerecha
         '
         'CancelButton
         '
@@ -104,7 +104,7 @@ Partial Class EmployeeCodeRequestForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.flecha_izquierda
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(16, 15)
         Me.CancelButton.Name = "Cancelar"
@@ -113,7 +113,7 @@ Partial Class EmployeeCodeRequestForm
         Me.CancelButton.TabIndex = 2
         Me.CancelButton.Text = "CANCELAR"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.moderno
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'MessageLabel
         '

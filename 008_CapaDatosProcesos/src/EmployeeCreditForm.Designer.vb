@@ -93,7 +93,7 @@ Partial Class EmployeeCreditForm
         Me.ExitButton2.TabIndex = 53
         Me.ExitButton2.Text = "Salir"
         Me.ExitButton2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonPie
+        Me.ExitButton2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Panel3
         '
@@ -163,7 +163,7 @@ Partial Class EmployeeCreditForm
         Me.ConsumedTodayValue2.Text = "4,00 €"
         Me.ConsumedTodayValue2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.ConsumedTodayValue2.Value = 4D
-        Me.ConsumedTodayValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.ConsumedTodayValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ConsumedTodayValue2.VerFechaLimite = New Date(CType(0, Long))
         Me.ConsumedTodayValue2.VerMoneda = True
         '
@@ -192,7 +192,7 @@ Partial Class EmployeeCreditForm
         Me.PendingCreditValue2.Text = "2,00 €"
         Me.PendingCreditValue2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.PendingCreditValue2.Value = 2D
-        Me.PendingCreditValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.PendingCreditValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.PendingCreditValue2.VerFechaLimite = New Date(CType(0, Long))
         Me.PendingCreditValue2.VerMoneda = True
         '
@@ -209,7 +209,7 @@ Partial Class EmployeeCreditForm
         Me.MaxCreditValue2.Text = "1,00 €"
         Me.MaxCreditValue2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.MaxCreditValue2.Value = 1D
-        Me.MaxCreditValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.MaxCreditValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.MaxCreditValue2.VerFechaLimite = New Date(CType(0, Long))
         Me.MaxCreditValue2.VerMoneda = True
         '
@@ -250,7 +250,7 @@ Partial Class EmployeeCreditForm
         Me.AvailableQuarterlyValue2.Text = "8,00 €"
         Me.AvailableQuarterlyValue2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.AvailableQuarterlyValue2.Value = New Decimal(New Integer() {800, 0, 0, 131072})
-        Me.AvailableQuarterlyValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.AvailableQuarterlyValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AvailableQuarterlyValue2.VerFechaLimite = New Date(CType(0, Long))
         Me.AvailableQuarterlyValue2.VerMoneda = True
         '
@@ -267,7 +267,7 @@ Partial Class EmployeeCreditForm
         Me.AvailableTodayValue2.Text = "8,00 €"
         Me.AvailableTodayValue2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.AvailableTodayValue2.Value = New Decimal(New Integer() {800, 0, 0, 131072})
-        Me.AvailableTodayValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Moneda
+        Me.AvailableTodayValue2.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AvailableTodayValue2.VerFechaLimite = New Date(CType(0, Long))
         Me.AvailableTodayValue2.VerMoneda = True
         '

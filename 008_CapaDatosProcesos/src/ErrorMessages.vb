@@ -854,6 +854,14 @@ Public Module ErrorMessages
     '-----------------------------------------------
 
   End Enum
+
+  ''' <summary>
+  ''' Adds "code: text" as a new line of mensaje, the error text a command hands back.
+  ''' </summary>
+  Public Sub AddError(ByRef mensaje As String, ByVal codigo As ErrorCode, ByVal texto As String)
+    Dim Linea As String = String.Format("{0}: {1}", CInt(codigo), texto)
+    If String.IsNullOrEmpty(mensaje) Then mensaje = Linea Else mensaje &= vbCrLf & Linea
+  End Sub
 End Module
 
 ''' <summary>

@@ -14,7 +14,7 @@ Partial Public Class FiscalInvoiceBuilder
         If documento Is Nothing OrElse documento.guc Is Nothing Then Return (Nothing, "")
 
         Dim flags As DocumentoVenta.DocumentFlags = Nothing
-        Dim tipoOrigen As TiposDocumento = CType(0, TiposDocumento)
+        Dim tipoOrigen As ModTiposTpv.TiposDocumento = CType(0, ModTiposTpv.TiposDocumento)
         If datosRectificacion IsNot Nothing Then flags = CType(datosRectificacion, DocumentoVenta.DocumentFlags) : tipoOrigen = flags.haf
 
         Dim tipoDocCliente As Decimal = documento.guc.TipoDocumento_Cliente
@@ -25,7 +25,7 @@ Partial Public Class FiscalInvoiceBuilder
         ' Otherwise the recipient block is left empty.
         Dim tieneCliente As Boolean = tipoDocCliente > 0 AndAlso String.IsNullOrEmpty(nifCliente) = False
 
-        Dim tipoDocumento As TiposDocumento = hpj(documento.guc.Tipo)
+        Dim tipoDocumento As ModTiposTpv.TiposDocumento = hpj(documento.guc.Tipo)
         Dim tipoFiscal = hpj(tipoDocumento, tieneCliente, tipoOrigen)
         ' Item2 False means this document type produces no fiscal record, so the function returns
         ' without an error.
@@ -105,7 +105,7 @@ Partial Public Class FiscalInvoiceBuilder
         failModel.FechaOperacion = hpj(documento.guc, offset)
         failModel.Descripcion = "Factura TPV"
         failModel.ImporteTotal = documento.guc.Total_Documento
-        If tipoDocumento = TiposDocumento.FacturaRectificativa Then
+        If tipoDocumento = ModTiposTpv.TiposDocumento.FacturaRectificativa Then
             failModel.FacturaRectificada_Serie = flags.hag
             failModel.FacturaRectificada_Numero = Convert.ToInt32(flags.hah)
             failModel.FacturaRectificada_Fecha = flags.hak
@@ -117,7 +117,7 @@ Partial Public Class FiscalInvoiceBuilder
 
         ' A ticket to correct takes its lines from the documents named in
         ' Serie_Albaran/Num_Albaran, unless incluirTodasLineas asks for the ticket's own lines.
-        If incluirTodasLineas OrElse tipoDocumento <> TiposDocumento.TicketARectificar Then
+        If incluirTodasLineas OrElse tipoDocumento <> ModTiposTpv.TiposDocumento.TicketARectificar Then
             For Each row As DsDocumentos.Documentos_LineasRow In documento.Lin(1).Select()
                 Dim errorLinea As String = hpj(failModel, regimenIva, row)
                 ' The first line error aborts the build, so no partial record is returned.

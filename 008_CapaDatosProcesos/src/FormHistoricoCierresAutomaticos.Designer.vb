@@ -84,7 +84,7 @@ Partial Class FormHistoricoCierresAutomaticos
         Me.SearchButton.TabIndex = 29
         Me.SearchButton.Text = "Buscar"
         Me.SearchButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Buscar
+        Me.SearchButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

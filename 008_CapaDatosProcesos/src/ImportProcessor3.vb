@@ -318,10 +318,10 @@ Partial Public Class ImportProcessor3
                         departmentRow = departments.FindByCodigo(departmentCode)
                         If departmentRow Is Nothing Then
                             departmentEditor.Nuevo(departmentCode)
-                            departmentEditor.aiea.Descripcion = "DEPARTAMENTO " & departmentCode.ToString
-                            departmentEditor.aiea.Descripcion_Abreviada = "DEPT." & departmentCode.ToString
-                            departmentEditor.aiea.Nivel_Impresion = 1
-                            departmentEditor.aiea.Tipo_Agrupacion_General = 1
+                            departmentEditor.CurrentRow.Descripcion = "DEPARTAMENTO " & departmentCode.ToString
+                            departmentEditor.CurrentRow.Descripcion_Abreviada = "DEPT." & departmentCode.ToString
+                            departmentEditor.CurrentRow.Nivel_Impresion = 1
+                            departmentEditor.CurrentRow.Tipo_Agrupacion_General = 1
                             departmentEditor.RellenaNulosCabecera()
                             If departmentEditor.Grabar(False, True, True, True) Then
                                 ' This cached row only marks the department as present for the

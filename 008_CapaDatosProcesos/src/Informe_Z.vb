@@ -104,7 +104,7 @@ Partial Public Class CashCountReport
             Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).NumericoInt1, False, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).NumericoInt2, False, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Cadena3 = "" & Traducs.Traducs.Traduc(212).ToUpper & "" & "(" & Cadena1 & "-" & Cadena2 & ")"
-            Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             ' Padding the label to Ancho - 12 makes label plus amount exactly Ancho wide, so
             ' amounts line up in the right-hand column on every line.
             Cadena2 = CapaUtil.zFormatStr.sString(Cadena3, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
@@ -117,7 +117,7 @@ Partial Public Class CashCountReport
                 Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).NumericoInt3, False, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).NumericoInt4, False, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena3 = "" & Traducs.Traducs.Traduc(6769) & "" & "(" & Cadena1 & "-" & Cadena2 & ")"
-                Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico2, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena2 = CapaUtil.zFormatStr.sString(Cadena3, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 Imp.EscribirTexto(Cadena2 & Cadena1)
                 Importe = Importe + drGeneral(0).Numerico2
@@ -125,7 +125,7 @@ Partial Public Class CashCountReport
                 Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).NumericoInt5, False, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).NumericoInt6, False, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena3 = "" & Traducs.Traducs.Traduc(6770) & "     " & "(" & Cadena1 & "-" & Cadena2 & ")"
-                Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico3, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena2 = CapaUtil.zFormatStr.sString(Cadena3, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 Imp.EscribirTexto(Cadena2 & Cadena1)
                 Importe = Importe + drGeneral(0).Numerico3
@@ -139,7 +139,7 @@ Partial Public Class CashCountReport
                 Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).NumericoInt3, False, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).NumericoInt4, False, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena3 = "" & Traducs.Traducs.Traduc(6769) & "" & "(" & Cadena1 & "-" & Cadena2 & ")"
-                Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico2, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena1 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Cadena2 = CapaUtil.zFormatStr.sString(Cadena3, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 Imp.EscribirTexto(Cadena2 & Cadena1)
                 Importe = Importe + drGeneral(0).Numerico2
@@ -148,7 +148,7 @@ Partial Public Class CashCountReport
             Imp.EscribirTexto("")
 
             Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(3777), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Imp.EscribirTexto(VarTrabajo.Ralla)
             ' Resets the sum so the collections section totals only its own lines, not the sales
@@ -165,7 +165,7 @@ Partial Public Class CashCountReport
                 Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6773), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             End If
 
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico4, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico4, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drGeneral(0).Numerico4
 
@@ -173,86 +173,86 @@ Partial Public Class CashCountReport
             ' as FACTURAS COBRADAS in the Else branch, so it is counted once either way.
             If AppConfiguration.abnz() Then
                 Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6774), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico5, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico5, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(Cadena1 & Cadena2)
                 Importe = Importe + drGeneral(0).Numerico5
 
                 Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6776), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico6, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico6, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(Cadena1 & Cadena2)
                 Importe = Importe + drGeneral(0).Numerico6
 
                 Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6777), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico7, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico7, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(Cadena1 & Cadena2)
                 Importe = Importe + drGeneral(0).Numerico7
             Else
                 If AppConfiguration.abod() Then
                     Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6774), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico5, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico5, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     Imp.EscribirTexto(Cadena1 & Cadena2)
                     Importe = Importe + drGeneral(0).Numerico5
                 End If
 
                 'rectificativas
                 Cadena1 = CapaUtil.zFormatStr.sString("FACTURAS RECTIFICATIVAS", VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico15, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico15, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(Cadena1 & Cadena2)
                 Importe = Importe + drGeneral(0).Numerico15
                 'FACTURAS COBRADAS
                 Cadena1 = CapaUtil.zFormatStr.sString("FACTURAS COBRADAS", VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico6, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico6, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(Cadena1 & Cadena2)
                 Importe = Importe + drGeneral(0).Numerico6
             End If
 
             Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6778), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico8, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico8, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drGeneral(0).Numerico8
 
             Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6779), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico9, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico9, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drGeneral(0).Numerico9
 
             Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6780), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico10, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico10, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drGeneral(0).Numerico10
 
             'QUEBRANTO CAJÓN AUÓMÁTICO
             Cadena1 = CapaUtil.zFormatStr.sString("QUEBRANTO CAJÓN AUÓMÁTICO", VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico17, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico17, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drGeneral(0).Numerico17
 
             'CONTABILIDAD CAJÓN AUTOMÁTICO (Entrada)
             Cadena1 = CapaUtil.zFormatStr.sString("CONTABILIDAD CAJÓN AUTOMÁTICO (Entrada)", VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico18, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico18, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drGeneral(0).Numerico18
 
             'CONTABILIDAD CAJÓN AUTOMÁTICO (Salida)
             Cadena1 = CapaUtil.zFormatStr.sString("CONTABILIDAD CAJÓN AUTOMÁTICO (Salida)", VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico19, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico19, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drGeneral(0).Numerico19
 
             'ERROR DE PAGO CAJÓN AUTOMÁTICO
             Cadena1 = CapaUtil.zFormatStr.sString("ERROR DE PAGO CAJÓN AUTOMÁTICO", VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico20, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico20, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drGeneral(0).Numerico20
 
             'Fin de impresión de todos los antiguos
             Imp.EscribirTexto("")
             Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(3777), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
 
             Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6781), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico11, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drGeneral(0).Numerico11, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             ' Importe is not reset after the total above, so this running figure is that total
             ' plus Numerico11. With collections of 150.00 and Numerico11 of 20.00, the next line
@@ -260,7 +260,7 @@ Partial Public Class CashCountReport
             Importe = Importe + drGeneral(0).Numerico11
 
             Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6782), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Imp.EscribirTexto(VarTrabajo.Ralla)
         End If
@@ -275,14 +275,14 @@ Partial Public Class CashCountReport
         Importe = 0
         For Each drFP In azen
             Cadena1 = CapaUtil.zFormatStr.sString(drFP.Cadena1, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drFP.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drFP.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drFP.Numerico1
         Next drFP
 
         Imp.EscribirTexto("")
         Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(3777), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-        Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+        Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
         Imp.EscribirTexto(Cadena1 & Cadena2)
         Imp.EscribirTexto(VarTrabajo.Ralla)
         Imp.EscribirTexto(Traducs.Traducs.Traduc(6785)) 'DETALLE DE IVA
@@ -291,14 +291,14 @@ Partial Public Class CashCountReport
         Importe = 0
         For Each drIva In azeo
             Cadena1 = CapaUtil.zFormatStr.sString(drIva.Cadena1, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drIva.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drIva.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drIva.Numerico1
         Next drIva
 
         Imp.EscribirTexto("")
         Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(3777), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-        Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+        Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
         Imp.EscribirTexto(Cadena1 & Cadena2)
         Imp.EscribirTexto(VarTrabajo.Ralla)
         Imp.EscribirTexto(Traducs.Traducs.Traduc(6786)) 'DESGLOSE DEL IVA
@@ -309,14 +309,14 @@ Partial Public Class CashCountReport
         ' Traduc(3777) used by the other sections.
         For Each drDeparPlus In azep
             Cadena1 = CapaUtil.zFormatStr.sString(drDeparPlus.Cadena1, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = CapaUtil.zFormatStr.sDecimal(drDeparPlus.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = CapaUtil.zFormatStr.sDecimal(drDeparPlus.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
             Importe = Importe + drDeparPlus.Numerico1
         Next drDeparPlus
 
         Imp.EscribirTexto("")
         Cadena1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6788), VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-        Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+        Cadena2 = CapaUtil.zFormatStr.sDecimal(Importe, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
         Imp.EscribirTexto(Cadena1 & Cadena2)
         Imp.EscribirTexto(VarTrabajo.Ralla)
 

@@ -108,12 +108,12 @@ Partial Public Class InvoiceCommandService
 
         Dim targetSeries = invoiceSeries
         Dim documentType = Me.GetDocumentType(order.Header)
-        If documentType = ModTiposTpv.TiposDocumento.No_Definido Then
+        If documentType = ModTiposTpv.TiposDocumento.Indistinto Then
             _log.AnyadirMensaje("  Imposible facturar: Tipo de documento no válido.")
             Return New InvoiceResult(InvoiceResult.ResultCode.Tipo_Documento_Pendiente_No_Permitido)
         End If
 
-        If order.Header.Tipo = ModTiposTpv.TiposComanda.SD Then
+        If order.Header.Tipo = ModTiposTpv.TiposComanda.Domicilio Then
             If Not customerDocument.IsExempt AndAlso Not customerDocument.IsRectified Then
                 _log.AnyadirMensaje("  Imposible facturar: Comanda de SD sin cliente.")
                 Return New InvoiceResult(InvoiceResult.ResultCode.SD_Sin_Cliente)
@@ -177,9 +177,9 @@ Partial Public Class InvoiceCommandService
         header.SendByEmail = (terminalConfig.TerminalSettings.Codigo_Config_Email > 0 AndAlso (Not String.IsNullOrEmpty(email) OrElse ((customerDocument.IsEnabled AndAlso customerDocument.IsPrinted))))
 
         If printDocument Then
-            header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Imprimir
+            header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Cerrar
         Else
-            header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.No_Imprimir
+            header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.CerrarSinImprimir
         End If
 
         Const isTest = False
@@ -241,7 +241,7 @@ Partial Public Class InvoiceCommandService
         If usesPendingSeries AndAlso seriesCatalog.IsTicketZeroSeries(header.DocumentSeries) OrElse
            order.Header.ComandaFacturada_Weblink AndAlso seriesCatalog.IsWeblinkSeries(header.DocumentSeries) Then
 
-            header.DocumentType = ModTiposTpv.TiposDocumento.Ticket_0
+            header.DocumentType = ModTiposTpv.TiposDocumento.TicketCero
             isTicketZero = True
             ticketZeroPending = usesPendingSeries
             ticketZeroWeblink = isWeblink
@@ -258,12 +258,12 @@ Partial Public Class InvoiceCommandService
         End If
 
         Select Case header.DocumentType
-            Case ModTiposTpv.TiposDocumento.Ticket, ModTiposTpv.TiposDocumento.Factura_Simplificada
+            Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.FacturaSimplificada
                 If Not seriesCatalog.IsSimplifiedSeries(header.DocumentSeries) Then
                     _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de FS.")
                     Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
                 End If
-            Case ModTiposTpv.TiposDocumento.Ticket_0
+            Case ModTiposTpv.TiposDocumento.TicketCero
                 If ticketZeroPending Then
                     If Not seriesCatalog.IsTicketZeroSeries(header.DocumentSeries) Then
                         _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de ticket 0.")
@@ -356,7 +356,7 @@ Partial Public Class InvoiceCommandService
 
         ' Ticket_0 documents neither earn points nor show an accumulated balance. The points added
         ' are net of gift points, e.g. 30 earned minus 10 gift adds 20.
-        If header.DocumentType <> ModTiposTpv.TiposDocumento.Ticket_0 Then
+        If header.DocumentType <> ModTiposTpv.TiposDocumento.TicketCero Then
             If terminalConfig.HasLoyalty Then
                 If document.Header.Total_Puntos <> 0 OrElse document.Header.Total_Puntos_Regalo <> 0 Then
                     loyaltyMessage = ""
@@ -367,7 +367,7 @@ Partial Public Class InvoiceCommandService
         End If
 
         ' Invoicing is blocked only when Ticket_0 came from the pending or weblink series rule.
-        If document.Header.Tipo = ModTiposTpv.TiposDocumento.Ticket_0 Then
+        If document.Header.Tipo = ModTiposTpv.TiposDocumento.TicketCero Then
             If isTicketZero Then
                 document.Header.FacturacionBloqueada = True
             End If
@@ -412,7 +412,7 @@ Partial Public Class InvoiceCommandService
 
         customerDocument.LinkDocument(document)
 
-        If header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Imprimir Then
+        If header.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Cerrar Then
             ' The status is read but not acted on, so printing, sending or publishing does not
             ' change the result.
             _productCatalogState.PrintDocument(document, terminal).GetStatus()

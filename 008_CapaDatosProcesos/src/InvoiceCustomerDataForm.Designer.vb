@@ -250,7 +250,7 @@ Partial Class InvoiceCustomerDataForm
         Me.AcceptButton.TabIndex = 50
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ZTecladoTactil1
         '

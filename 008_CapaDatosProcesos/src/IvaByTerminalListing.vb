@@ -133,12 +133,12 @@ Partial Public Class SalesReports3
                     If dato > CDate("01/01/1500") And R.Fecha <> dato Then
                         For I = 0 To 999
                             If prciva(I) = "X" Then
-                                FechaT = zFormatStr.sFecha(dato, zFormatStr.TipoFecha.DiaSemanaLargo, Nothing, _
-                                10, zFormatStr.TipoAlineado.IzqSinRelleno)
-                                Base = zFormatStr.sDecimal(bases(I), zFormatStr.TipoDecimales.Dinamico, 2, True, False, 7, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                                Iva = zFormatStr.sDecimal(cuotaiva(I), zFormatStr.TipoDecimales.Dinamico, 2, True, False, 4, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                                Cuota = zFormatStr.sDecimal(prcbase(I), zFormatStr.TipoDecimales.Dinamico, 2, True, False, 7, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                                Total = zFormatStr.sDecimal(totales(I), zFormatStr.TipoDecimales.Dinamico, 2, True, False, 8, zFormatStr.TipoAlineado.DerechaSinRelleno)
+                                FechaT = zFormatStr.sFecha(dato, zFormatStr.TipoFecha.SoloFecha, Nothing, _
+                                10, zFormatStr.TipoAlineado.Izquierda)
+                                Base = zFormatStr.sDecimal(bases(I), zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                                Iva = zFormatStr.sDecimal(cuotaiva(I), zFormatStr.TipoDecimales.Basico, 2, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                                Cuota = zFormatStr.sDecimal(prcbase(I), zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                                Total = zFormatStr.sDecimal(totales(I), zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
 
                                 ' The date is printed only on the first rate line of each day.
                                 ' Later lines are indented 11 spaces, the width of the
@@ -271,12 +271,12 @@ Partial Public Class SalesReports3
                 If dato > CDate("01/01/1500") Then
                     For I = 0 To 999
                         If prciva(I) = "X" Then
-                            FechaT = zFormatStr.sFecha(dato, zFormatStr.TipoFecha.DiaSemanaLargo, Nothing, _
-                            10, zFormatStr.TipoAlineado.IzqSinRelleno)
-                            Base = zFormatStr.sDecimal(bases(I), zFormatStr.TipoDecimales.Dinamico, 2, True, False, 7, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                            Iva = zFormatStr.sDecimal(cuotaiva(I), zFormatStr.TipoDecimales.Dinamico, 2, True, False, 4, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                            Cuota = zFormatStr.sDecimal(prcbase(I), zFormatStr.TipoDecimales.Dinamico, 2, True, False, 7, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                            Total = zFormatStr.sDecimal(totales(I), zFormatStr.TipoDecimales.Dinamico, 2, True, False, 8, zFormatStr.TipoAlineado.DerechaSinRelleno)
+                            FechaT = zFormatStr.sFecha(dato, zFormatStr.TipoFecha.SoloFecha, Nothing, _
+                            10, zFormatStr.TipoAlineado.Izquierda)
+                            Base = zFormatStr.sDecimal(bases(I), zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                            Iva = zFormatStr.sDecimal(cuotaiva(I), zFormatStr.TipoDecimales.Basico, 2, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                            Cuota = zFormatStr.sDecimal(prcbase(I), zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                            Total = zFormatStr.sDecimal(totales(I), zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
 
                             If ImprimirFecha = False Then
                                 m_clsImpresionGeneral.EscribirTexto(FechaT & " " & Base & " " & Iva & " " & Cuota & " " & Total)
@@ -301,9 +301,9 @@ Partial Public Class SalesReports3
                 ' TotalGeneral is zeroed for each terminal, so this is the terminal's base plus
                 ' tax, e.g. 1000 + 210 = 1210.
                 TotalGeneral += TotaltBase + TotaltCuota
-                Base = zFormatStr.sDecimal(TotaltBase, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                Iva = zFormatStr.sDecimal(TotaltCuota, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 8, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                Total = zFormatStr.sDecimal(TotalGeneral, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 8, zFormatStr.TipoAlineado.DerechaSinRelleno)
+                Base = zFormatStr.sDecimal(TotaltBase, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Iva = zFormatStr.sDecimal(TotaltCuota, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Total = zFormatStr.sDecimal(TotalGeneral, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                 m_clsImpresionGeneral.EscribirTexto(Traduc(3777).ToUpper & "   " & Base & "     " & Iva & " " & Total)
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
 
@@ -315,11 +315,11 @@ Partial Public Class SalesReports3
                 ' Per-rate summary for this terminal, ordered by rate (Numerico1). The rate is
                 ' rounded to 2 decimals. Total is Numerico2 + Numerico3.
                 For Each R3 In azdf.Select("Terminal = " & term(y), "Numerico1")
-                    Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Redondeo, 2, True, False, 5, _
-                    CapaUtil.zFormatStr.TipoAlineado.IzqSinRelleno)
-                    Base = zFormatStr.sDecimal(R3.Numerico2, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                    Iva = zFormatStr.sDecimal(R3.Numerico3, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                    Total = zFormatStr.sDecimal(R3.Numerico2 + R3.Numerico3, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)
+                    Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 5, _
+                    CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    Base = zFormatStr.sDecimal(R3.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Iva = zFormatStr.sDecimal(R3.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Total = zFormatStr.sDecimal(R3.Numerico2 + R3.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     m_clsImpresionGeneral.EscribirTexto(Cuota & "    " & Base & "     " & Iva & " " & Total)
                 Next
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
@@ -336,11 +336,11 @@ Partial Public Class SalesReports3
                 m_clsImpresionGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     " & "TOTAL")
 
                 For Each R3 As DsInformes.IvaRow In azdg.Select()
-                    Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Redondeo, 2, True, False, 5, _
-                    CapaUtil.zFormatStr.TipoAlineado.IzqSinRelleno)
-                    Base = zFormatStr.sDecimal(R3.Numerico2, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                    Iva = zFormatStr.sDecimal(R3.Numerico3, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)
-                    Total = zFormatStr.sDecimal(R3.Numerico2 + R3.Numerico3, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)
+                    Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 5, _
+                    CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    Base = zFormatStr.sDecimal(R3.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Iva = zFormatStr.sDecimal(R3.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Total = zFormatStr.sDecimal(R3.Numerico2 + R3.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     m_clsImpresionGeneral.EscribirTexto(Cuota & "    " & Base & "     " & Iva & " " & Total)
                 Next
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)

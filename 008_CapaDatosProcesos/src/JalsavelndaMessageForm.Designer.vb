@@ -111,7 +111,7 @@ Partial Class JalsavelndaMessageForm
         Me.HoraValue.Text = "0:00:00"
         Me.HoraValue.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.HoraValue.Value = New Date(2008, 12, 12, 0, 0, 0, 0)
-        Me.HoraValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.HoraMinutos
+        Me.HoraValue.VerFechaComo = CapaUtil.zFormatStr.TipoFecha.SoloHoraMin
         Me.HoraValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'MessageLabel
@@ -165,7 +165,7 @@ Partial Class JalsavelndaMessageForm
         Me.ClearButton.ConHover = True
         Me.ClearButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Limpiar
+        Me.ClearButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.ClearButton.Image = Nothing
         Me.ClearButton.Location = New System.Drawing.Point(615, 13)
         Me.ClearButton.Name = "BtnAceptar"
@@ -174,7 +174,7 @@ Partial Class JalsavelndaMessageForm
         Me.ClearButton.TabIndex = 101
         Me.ClearButton.Text = "Borrar"
         Me.ClearButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Atras
+        Me.ClearButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaIzquierda
         '
         'ClearMessageButton
         '
@@ -184,7 +184,7 @@ Partial Class JalsavelndaMessageForm
         Me.ClearMessageButton.ConHover = True
         Me.ClearMessageButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ClearMessageButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearMessageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.ClearMessageButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ClearMessageButton.Image = Nothing
         Me.ClearMessageButton.Location = New System.Drawing.Point(166, 13)
         Me.ClearMessageButton.Name = "BtnBorrarMensaje"
@@ -193,7 +193,7 @@ Partial Class JalsavelndaMessageForm
         Me.ClearMessageButton.TabIndex = 100
         Me.ClearMessageButton.Text = "Borrar Mensaje"
         Me.ClearMessageButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearMessageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Actuc
+        Me.ClearMessageButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'RefreshTimer
         '

@@ -82,7 +82,7 @@ Partial Public Class LineItemValidator
             End If
 
 
-            If AppState.AppSettings.Activar_Trazabilidad Then
+            If AppState.GeneralParams.Activar_Trazabilidad Then
                 ' A traceable article must carry a batch, and a non-traceable one must carry none.
                 If PuedoValidar(row, col, Traduc(5700), "Articulo_Trazabilidad", "Lote") Then
                     If CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad Then
@@ -108,7 +108,7 @@ Partial Public Class LineItemValidator
                 End If
             End If
 
-            If AppState.AppSettings.Activar_NumerosDeSerie Then
+            If AppState.GeneralParams.Activar_NumerosDeSerie Then
                 ' A serial-numbered article moves exactly one unit per line, either in (1) or out
                 ' (-1).
                 If PuedoValidar(row, col, Traduc(8682), "Articulo_NSerie", "UdsCoef") AndAlso CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie AndAlso CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> 1 AndAlso CType(row, DsMovimientos.LineasFacturasRow).UdsCoef <> -1 Then ActivaError("") 'Si el artículo requiere núm. de serie el coef. debe ser uno

@@ -46,7 +46,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim filtroTerminales As String = GroupFilterBuilder.FiltroTerminalesGrupo(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim filtroTerminales As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If filtroTerminales.Trim = "()" Then
                     filtroTerminales = " (Terminal = 0) "
                 End If

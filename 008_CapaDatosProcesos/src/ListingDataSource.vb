@@ -173,23 +173,23 @@ Partial Public Class SalesReports3
 
                         'Base
                         'Cadena
-                        sCampo3 = zFormatStr.sDecimal(dBase, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        sCampo3 = zFormatStr.sDecimal(dBase, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
 
                         'IVA
                         'Cadena
-                        sCampo4 = zFormatStr.sDecimal(dIVA, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                        sCampo4 = zFormatStr.sDecimal(dIVA, zFormatStr.TipoDecimales.Basico, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
 
                         'Total
                         'Cadena
-                        sCampo5 = zFormatStr.sDecimal(dTotal, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                        sCampo5 = zFormatStr.sDecimal(dTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
 
                         'Num. Impre
                         'Cadena
-                        sCampo6 = zFormatStr.sDecimal(DtLinea.Num_Impresiones, zFormatStr.TipoDecimales.Decimal0, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
+                        sCampo6 = zFormatStr.sDecimal(DtLinea.Num_Impresiones, zFormatStr.TipoDecimales.Basico, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
 
                         'Primera Forma Pago
                         'Cadena
-                        sCampo7 = zFormatStr.sDecimal(DtLinea.Primera_FormaPago, zFormatStr.TipoDecimales.Decimal0, 0, True, False, 2, zFormatStr.TipoAlineado.Derecha)
+                        sCampo7 = zFormatStr.sDecimal(DtLinea.Primera_FormaPago, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Derecha)
 
                         'Montamos la linea a mostrar
                         '-------------------------------
@@ -207,9 +207,9 @@ Partial Public Class SalesReports3
                 'Totalización y Resumen
                 '----------------------------------------
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
-                sBase = zFormatStr.sDecimal(dTotBase, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                sIVA = zFormatStr.sDecimal(dTotIVA, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                sTotal = zFormatStr.sDecimal(dTotTotal, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                sBase = zFormatStr.sDecimal(dTotBase, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                sIVA = zFormatStr.sDecimal(dTotIVA, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                sTotal = zFormatStr.sDecimal(dTotTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 zClsImp.EscribirTexto(Traduc(3777) & sBase & " " & sIVA & " " & sTotal)
 
                 'Tipos de IVA
@@ -225,9 +225,9 @@ Partial Public Class SalesReports3
                 ' its own rates.
                 For Each DtlTipoIva As DsInformes.IvaRow In DtResumenIva
                     If DtlTipoIva.Terminal = ArrayTerm(IndiceTerm) Then
-                        sBase = zFormatStr.sDecimal(DtlTipoIva.Numerico1, zFormatStr.TipoDecimales.Decimal5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                        sIVA = zFormatStr.sDecimal(DtlTipoIva.Numerico2, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                        sTotal = zFormatStr.sDecimal(DtlTipoIva.Numerico3, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        sBase = zFormatStr.sDecimal(DtlTipoIva.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+                        sIVA = zFormatStr.sDecimal(DtlTipoIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        sTotal = zFormatStr.sDecimal(DtlTipoIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         zClsImp.EscribirTexto(sBase & "    " & sIVA & "     " & sTotal)
                     End If
                 Next
@@ -247,17 +247,17 @@ Partial Public Class SalesReports3
 
                 For Each TotalPago As DsInformes.FpRow In DtResumenFp
                     If TotalPago.Terminal = ArrayTerm(IndiceTerm) Then
-                        sBase = zFormatStr.sDecimal(TotalPago.Numerico1, zFormatStr.TipoDecimales.Decimal0, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        sBase = zFormatStr.sDecimal(TotalPago.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         sIVA = zFormatStr.sString(TotalPago.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
                         ' A zero count prints four blanks, the width of the count column, so the
                         ' amount column stays aligned.
                         If TotalPago.NumericoInt1 = 0 Then
                             sTotal = "    "
                         Else
-                            sTotal = zFormatStr.sDecimal(TotalPago.NumericoInt1, zFormatStr.TipoDecimales.Decimal0, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                            sTotal = zFormatStr.sDecimal(TotalPago.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
                         End If
 
-                        sTotBase = zFormatStr.sDecimal(TotalPago.Numerico2, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        sTotBase = zFormatStr.sDecimal(TotalPago.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         zClsImp.EscribirTexto(sBase & " " & sIVA & " " & sTotal & " " & sTotBase)
                         dTotBase = dTotBase + TotalPago.NumericoInt1
                         dTotIVA = dTotIVA + TotalPago.Numerico2
@@ -269,9 +269,9 @@ Partial Public Class SalesReports3
                 If dTotBase = 0 Then
                     sBase = "    "
                 Else
-                    sBase = zFormatStr.sDecimal(dTotBase, zFormatStr.TipoDecimales.Decimal0, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                    sBase = zFormatStr.sDecimal(dTotBase, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
                 End If
-                sTotBase = zFormatStr.sDecimal(dTotIVA, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                sTotBase = zFormatStr.sDecimal(dTotIVA, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 zClsImp.EscribirTexto(Traduc(3777) & Space(17) & " " & sBase & " " & sTotBase)
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
                 zClsImp.EscribirTexto(" ")
@@ -358,7 +358,7 @@ Partial Public Class SalesReports3
             'Seleccion por Grupo de Terminales...
             If ParametroSQL("OpcionListar") = "'G'" Then
 
-                OrdenGrupo = GroupFilterBuilder.RgaTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                OrdenGrupo = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
                 If OrdenGrupo.Trim = "()" Then
                     OrdenGrupo = " (Terminal = 0) "

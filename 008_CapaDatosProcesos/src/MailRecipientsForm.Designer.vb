@@ -165,7 +165,7 @@ Partial Class MailRecipientsForm
         Me.ButtonAccept.TabIndex = 7
         Me.ButtonAccept.Text = "Aceptar"
         Me.ButtonAccept.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonAccept.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imagen
+        Me.ButtonAccept.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ButtonCancel
         '
@@ -183,7 +183,7 @@ Partial Class MailRecipientsForm
         Me.ButtonCancel.TabIndex = 6
         Me.ButtonCancel.Text = "Cancelar"
         Me.ButtonCancel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonCancel.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImagenTexto
+        Me.ButtonCancel.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'ButtonDeleteLine
         '
@@ -191,7 +191,7 @@ Partial Class MailRecipientsForm
         Me.ButtonDeleteLine.ConHover = True
         Me.ButtonDeleteLine.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonDeleteLine.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonDeleteLine.Icono = CapaRecursos.BotonNaranja.IconoBoton.AgregarImagen
+        Me.ButtonDeleteLine.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.ButtonDeleteLine.Image = Nothing
         Me.ButtonDeleteLine.Location = New System.Drawing.Point(240, 15)
         Me.ButtonDeleteLine.Name = "btnBorrarLinea"

@@ -354,18 +354,18 @@ Partial Public Class ArticleImporter3
             ' All twelve numbering options are switched off before Label is read, so
             ' NuevaNumeracionInformes always stores the all-off label. The same object is reused
             ' for every record.
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe01, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe02, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe03, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe04, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe05, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe06, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe07, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe08, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe09, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe10, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe11, False)
-            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Informe12, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Tickets_Barra, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Tickets_Mesas, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Facturas_Albaranes, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Resumen_Total, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Traspaso_Hotel, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Mesas, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Facturas_Pendientes, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Invitaciones, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Propinas, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Invitaciones_Mesas, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.Menus, False)
+            numeracionInformes.SetOption(SyncOptionsB.SyncOptionsBKind.FastFood, False)
             parametros.Fila.NuevaNumeracionInformes = numeracionInformes.Label
             ' Nothing here sets options on configInformes, so its label is the one it had when
             ' created.

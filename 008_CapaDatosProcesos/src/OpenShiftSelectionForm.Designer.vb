@@ -211,7 +211,7 @@
         Me.OpenShiftButton.ConHover = True
         Me.OpenShiftButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.OpenShiftButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OpenShiftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Seguir
+        Me.OpenShiftButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.OpenShiftButton.Image = Nothing
         Me.OpenShiftButton.Location = New System.Drawing.Point(287, 15)
         Me.OpenShiftButton.Name = "BotonAbrirTurno"
@@ -220,7 +220,7 @@
         Me.OpenShiftButton.TabIndex = 24
         Me.OpenShiftButton.Text = "Abrir Turno"
         Me.OpenShiftButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.OpenShiftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.CuadroVerde
+        Me.OpenShiftButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'AcceptButton
         '
@@ -238,7 +238,7 @@
         Me.AcceptButton.TabIndex = 23
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.CuadroVerdeConIcono
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ExitButton
         '
@@ -256,7 +256,7 @@
         Me.ExitButton.TabIndex = 22
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.CuadroRojoConIcono
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'FormCajaAbrirSeleccionar
         '

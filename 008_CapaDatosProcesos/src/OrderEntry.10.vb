@@ -119,7 +119,7 @@ Partial Public Class OrderEntry
                 End If
                 ' Tipo is held as Decimal and goes through Integer to reach the enum.
                 Dim docType As CapaUtil.ModTiposTpv.TiposDocumento = CType(CInt(document.guc.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)
-                If docType = CapaUtil.ModTiposTpv.TiposDocumento.Abono Then
+                If docType = CapaUtil.ModTiposTpv.TiposDocumento.FacturaRectificativa Then
                     MessageBoxError(Traducs.Traducs.Traduc(9311), False, False)
                     Return
                 End If
@@ -157,19 +157,19 @@ Partial Public Class OrderEntry
                     End If
                     ' Any Credito, Habitacion, Vale or Cheque payment on the original blocks the
                     ' refund.
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Credito, document, 0D) > 0 Then
+                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.PagoDiferido, document, 0D) > 0 Then
                         MessageBoxError(Traducs.Traducs.Traduc(9326), False, False)
                         Return
                     End If
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Habitacion, document, 0D) > 0 Then
+                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.TraspasoHotel, document, 0D) > 0 Then
                         MessageBoxError(Traducs.Traducs.Traduc(9327), False, False)
                         Return
                     End If
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Vale, document, 0D) > 0 Then
+                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.ValeRecibido, document, 0D) > 0 Then
                         MessageBoxError(Traducs.Traducs.Traduc(9328), False, False)
                         Return
                     End If
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Cheque, document, 0D) > 0 Then
+                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.ChequeRegalo, document, 0D) > 0 Then
                         MessageBoxError(Traducs.Traducs.Traduc(9329), False, False)
                         Return
                     End If
@@ -181,7 +181,7 @@ Partial Public Class OrderEntry
                     Dim cardState As CardPaymentService.CardTransactionState = CardPaymentService.CardTransactionState.Ninguna
                     Dim cardCode As Decimal = 0D
                     Dim cardBalance As Decimal = 0D
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Monedero, document, cardBalance) <> 0 Then
+                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaPrepago, document, cardBalance) <> 0 Then
                         If CapaUtil.zClsAplicacion.EstoyDesconectado Then
                             MessageBoxError(Traducs.Traducs.Traduc(9332), False, False)
                             Return
@@ -230,9 +230,9 @@ Partial Public Class OrderEntry
                             If hangers.Count > 0 Then
                                 Dim message As String
                                 Select Case docType
-                                    Case CapaUtil.ModTiposTpv.TiposDocumento.Ticket, CapaUtil.ModTiposTpv.TiposDocumento.FacturaSimplificada
+                                    Case CapaUtil.ModTiposTpv.TiposDocumento.TicketBarra, CapaUtil.ModTiposTpv.TiposDocumento.FacturaSimplificada
                                         message = Traducs.Traducs.Traduc(9304)
-                                    Case CapaUtil.ModTiposTpv.TiposDocumento.Factura
+                                    Case CapaUtil.ModTiposTpv.TiposDocumento.FacturaMesa
                                         message = Traducs.Traducs.Traduc(9306)
                                     Case Else
                                         message = Traducs.Traducs.Traduc(9309)
@@ -263,10 +263,10 @@ Partial Public Class OrderEntry
                         ' GenerarAbonoConLineas.
                         If okj(1, authorization) Then
                             Dim cardReference As String = ""
-                            If header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.Tarjeta) OrElse header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaManual) Then
+                            If header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago) OrElse header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaManual) Then
                                 ' docType can never be Abono here, because credit notes were
                                 ' rejected above, so ota always receives False.
-                                If Not ota(creditSeries, docType = CapaUtil.ModTiposTpv.TiposDocumento.Abono, cardDocumentNumber) Then
+                                If Not ota(creditSeries, docType = CapaUtil.ModTiposTpv.TiposDocumento.FacturaRectificativa, cardDocumentNumber) Then
                                     Return
                                 End If
                                 cardReference = DocumentoVenta.gyo(creditSeries, cardDocumentNumber)
@@ -275,7 +275,7 @@ Partial Public Class OrderEntry
                             ' original Referencia_Visa. No lets the user pick another payment
                             ' method. Cancel is the default and stops the refund. With several
                             ' card payments the user must always pick a method.
-                            Dim cardCount As Integer = oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Tarjeta, document, cardAmount)
+                            Dim cardCount As Integer = oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago, document, cardAmount)
                             If cardCount >= 1 Then
                                 If cardCount = 1 Then
                                     Dim answer As DialogResult = MessageBoxPregunta(String.Format(Traducs.Traducs.Traduc(21085), CapaUtil.zDecimales.bDecPrecioParaTotal(cardAmount)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, DialogResult.Cancel)
@@ -299,7 +299,7 @@ Partial Public Class OrderEntry
                                         End If
                                         ' The chosen method goes to header.qcq before the cash
                                         ' totals are read from the header below.
-                                        header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.Tarjeta, selectedMethod)
+                                        header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago, selectedMethod)
                                     Else
                                         Dim paymentLines As List(Of PaymentMethodAmount) = header.Lines
                                         Dim cardLine As PaymentMethodAmount = paymentLines.Find(AddressOf PredicateCache.Instance.plk)
@@ -325,7 +325,7 @@ Partial Public Class OrderEntry
                                     If cancelChoice Then
                                         Return
                                     End If
-                                    header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.Tarjeta, chosenMethod)
+                                    header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago, chosenMethod)
                                 End If
                             End If
                             Dim closingText As String = ""
@@ -371,7 +371,7 @@ Partial Public Class OrderEntry
                             Dim creditNumber As Decimal = 0D
                             ' osy supplies the credit note number and whether a copy is printed.
                             ' If it returns False nothing is created.
-                            If osy(creditSeries, header.DocumentType = CapaUtil.ModTiposTpv.TiposDocumento.Abono, creditNumber, printCopy, False) Then
+                            If osy(creditSeries, header.DocumentType = CapaUtil.ModTiposTpv.TiposDocumento.FacturaRectificativa, creditNumber, printCopy, False) Then
                                 Dim creditNote As New DocumentoVenta(True, True, True, True, True, True, True, True)
                                 Dim errorText As String = creditNote.GenerarAbonoConLineas(document, header, creditSeries, creditNumber, _sessionDate, TerminalId, authorization, CashDesk.Codigo, cashHandled, refundCash, _configuration.PaymentMethod3.Codigo, refundCashCode, paidAmount, deliveredAmount, changeAmount)
                                 ' A non-empty error text stops the refund before anything is
@@ -482,7 +482,7 @@ Partial Public Class OrderEntry
                                 ' Tickets and simplified invoices go to nog only when
                                 ' Imprimir_Ticket is set or the user answers Yes, whose default is
                                 ' No. Other document types always go to nog.
-                                If creditType = CapaUtil.ModTiposTpv.TiposDocumento.Ticket OrElse creditType = CapaUtil.ModTiposTpv.TiposDocumento.FacturaSimplificada Then
+                                If creditType = CapaUtil.ModTiposTpv.TiposDocumento.TicketBarra OrElse creditType = CapaUtil.ModTiposTpv.TiposDocumento.FacturaSimplificada Then
                                     If _configuration.TerminalSettings.Imprimir_Ticket OrElse MessageBoxPregunta(Traducs.Traducs.Traduc(13257), MessageBoxButtons.YesNo, DialogResult.No) = DialogResult.Yes Then
                                         nog(creditNote, True, False, False, False, False, False, False)
                                     End If
@@ -650,7 +650,7 @@ Partial Public Class OrderEntry
                         calculator.FirstIndex = OrderNumber
                         calculator.TerminalPriceTypeRow = _configuration.TerminalPriceType
                         ' RoomPriceTypeRow is set only for Salon orders.
-                        If calculator.OrderType = CapaUtil.ModTiposTpv.TiposComanda.Salon Then
+                        If calculator.OrderType = CapaUtil.ModTiposTpv.TiposComanda.Mesa Then
                             calculator.RoomPriceTypeRow = _configuration.rmh(OrderNumber)
                         End If
                         calculator.ProfileArticleRow = profileArticle

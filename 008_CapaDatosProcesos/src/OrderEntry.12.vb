@@ -246,7 +246,7 @@ Partial Public Class OrderEntry
             isSubtable = True
         End If
         ' Dividing into tickets applies only to Mostrador orders.
-        If order.bcdm AndAlso _orderType = TiposComanda.Mostrador Then
+        If order.bcdm AndAlso _orderType = TiposComanda.Barra Then
             'REGION VALIDACIONES
             If ouk(order) = False Then
                 MessageBoxError(String.Format(Traduc(9905) & vbCrLf + vbCrLf + Traduc(22691), zDecimales.bDecPrecioParaTotal(AppState.GeneralParams.ImporteMaximoFacturarComanda)), False, False)

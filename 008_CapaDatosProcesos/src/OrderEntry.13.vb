@@ -104,7 +104,7 @@ Partial Public Class OrderEntry
 
         ' The combined article is looked up only when both a combination type and a positive
         ' auxiliary PLU are present. Both must resolve before any combined state is set up below.
-        If Not TipoCombinacionPlus = CapaUtil.ModTiposTpv.CombinacionesPlus.Ninguno AndAlso PLU_Auxiliar_Combinado > 0 Then
+        If Not TipoCombinacionPlus = CapaUtil.ModTiposTpv.CombinacionesPlus.Normal AndAlso PLU_Auxiliar_Combinado > 0 Then
 
             ArticuloPerfil_AC = _configuration.rho(PLU_Auxiliar_Combinado, Me.nrb())
             Tpv_Articulo_AC = _configuration.rhn(PLU_Auxiliar_Combinado)
@@ -112,9 +112,9 @@ Partial Public Class OrderEntry
             If Tpv_Articulo_AC Is Nothing Then
                 Dim Msg As String = ""
                 Select Case TipoCombinacionPlus
-                    Case CapaUtil.ModTiposTpv.CombinacionesPlus.Piezas
+                    Case CapaUtil.ModTiposTpv.CombinacionesPlus.Combinado
                         Msg = String.Format(Traducs.Traducs.Traduc(10024), PLU_Auxiliar_Combinado, ArticuloPerfil.Descripcion.Trim)
-                    Case CapaUtil.ModTiposTpv.CombinacionesPlus.Bicomponente
+                    Case CapaUtil.ModTiposTpv.CombinacionesPlus.Mitad
                         Msg = String.Format(Traducs.Traducs.Traduc(10025), PLU_Auxiliar_Combinado, ArticuloPerfil.Descripcion.Trim)
                     Case Else
                         Msg = String.Format(Traducs.Traducs.Traduc(10026), PLU_Auxiliar_Combinado, ArticuloPerfil.Descripcion.Trim)
@@ -131,7 +131,7 @@ Partial Public Class OrderEntry
 
             Select Case TipoCombinacionPlus
 
-                Case CapaUtil.ModTiposTpv.CombinacionesPlus.Piezas
+                Case CapaUtil.ModTiposTpv.CombinacionesPlus.Combinado
 
                     'Es un Plus de Piezas
                     Me.IsSplit = True
@@ -153,7 +153,7 @@ Partial Public Class OrderEntry
                         Dpto_Linea = LineaDocumento.Departamento_Principal_Aux_Combinado
                     End If
 
-                Case CapaUtil.ModTiposTpv.CombinacionesPlus.Bicomponente
+                Case CapaUtil.ModTiposTpv.CombinacionesPlus.Mitad
 
                     'Es un Plus de Bicomponente
                     Me._isSplitActive = True

@@ -169,11 +169,11 @@ Partial Public Class OrderEntry
                 Select Case pAvisos
                     Case 1
                         Select Case eTipoDocumentoSerie
-                            Case ModTiposTpv.TiposDocumento.Ticket, ModTiposTpv.TiposDocumento.TicketRegalo
+                            Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.TicketRegalo
                                 pPregunta = Traducs.Traducs.Traduc(9837)
-                            Case ModTiposTpv.TiposDocumento.FacturaSimplificada, ModTiposTpv.TiposDocumento.FacturaClientes, ModTiposTpv.TiposDocumento.FacturaAutomatica
+                            Case ModTiposTpv.TiposDocumento.FacturaSimplificada, ModTiposTpv.TiposDocumento.FacturaMesa, ModTiposTpv.TiposDocumento.FacturaAutomatica
                                 pPregunta = Traducs.Traducs.Traduc(9838)
-                            Case ModTiposTpv.TiposDocumento.AlbaranClientes
+                            Case ModTiposTpv.TiposDocumento.Albaran
                                 pPregunta = Traducs.Traducs.Traduc(9839)
                             Case Else
                                 pPregunta = Traducs.Traducs.Traduc(9836)
@@ -181,11 +181,11 @@ Partial Public Class OrderEntry
                         pPregunta = pPregunta & vbCrLf & Traducs.Traducs.Traduc(9840)
                     Case 2
                         Select Case eTipoDocumentoSerie
-                            Case ModTiposTpv.TiposDocumento.Ticket, ModTiposTpv.TiposDocumento.TicketRegalo
+                            Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.TicketRegalo
                                 pPregunta = Traducs.Traducs.Traduc(9843)
-                            Case ModTiposTpv.TiposDocumento.FacturaSimplificada, ModTiposTpv.TiposDocumento.FacturaClientes, ModTiposTpv.TiposDocumento.FacturaAutomatica
+                            Case ModTiposTpv.TiposDocumento.FacturaSimplificada, ModTiposTpv.TiposDocumento.FacturaMesa, ModTiposTpv.TiposDocumento.FacturaAutomatica
                                 pPregunta = Traducs.Traducs.Traduc(9844)
-                            Case ModTiposTpv.TiposDocumento.AlbaranClientes
+                            Case ModTiposTpv.TiposDocumento.Albaran
                                 pPregunta = Traducs.Traducs.Traduc(9845)
                             Case Else
                                 pPregunta = Traducs.Traducs.Traduc(9841)
@@ -193,11 +193,11 @@ Partial Public Class OrderEntry
                         pPregunta = pPregunta & vbCrLf & Traducs.Traducs.Traduc(9846)
                     Case 3
                         Select Case eTipoDocumentoSerie
-                            Case ModTiposTpv.TiposDocumento.Ticket, ModTiposTpv.TiposDocumento.TicketRegalo
+                            Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.TicketRegalo
                                 pPregunta = Traducs.Traducs.Traduc(9849)
-                            Case ModTiposTpv.TiposDocumento.FacturaSimplificada, ModTiposTpv.TiposDocumento.FacturaClientes, ModTiposTpv.TiposDocumento.FacturaAutomatica
+                            Case ModTiposTpv.TiposDocumento.FacturaSimplificada, ModTiposTpv.TiposDocumento.FacturaMesa, ModTiposTpv.TiposDocumento.FacturaAutomatica
                                 pPregunta = Traducs.Traducs.Traduc(9851)
-                            Case ModTiposTpv.TiposDocumento.AlbaranClientes
+                            Case ModTiposTpv.TiposDocumento.Albaran
                                 pPregunta = Traducs.Traducs.Traduc(9853)
                             Case Else
                                 pPregunta = Traducs.Traducs.Traduc(9847)
@@ -302,16 +302,16 @@ Partial Public Class OrderEntry
             .IsSent = True
             ' Counter sales to exempt customers take IsSent from ConCliente_FS. IsLocked and
             ' IsVoided choose between delivery note and invoice further down.
-            If _orderType = ModTiposTpv.TiposComanda.Mostrador AndAlso pMensajesAuxiliaresCruzado.IsExempt Then
+            If _orderType = ModTiposTpv.TiposComanda.Barra AndAlso pMensajesAuxiliaresCruzado.IsExempt Then
                 .IsSent = _configuration.Parametros.ConCliente_FS
             End If
 
             If Not AppConfiguration.MotorPOSMenu_Activo() Then
-                .IsLocked = (_orderType = ModTiposTpv.TiposComanda.Mostrador AndAlso
+                .IsLocked = (_orderType = ModTiposTpv.TiposComanda.Barra AndAlso
                      pMensajesAuxiliaresCruzado.IsGift AndAlso
                      _configuration.Parametros.ConCliente_AL AndAlso ConfigContext.TienePermisoAuxiliarActivo)
 
-                .IsVoided = (_orderType = ModTiposTpv.TiposComanda.Mostrador AndAlso
+                .IsVoided = (_orderType = ModTiposTpv.TiposComanda.Barra AndAlso
                      pMensajesAuxiliaresCruzado.IsGift AndAlso
                      _configuration.Parametros.ConCliente_FA AndAlso
                      ConfigContext.TienePermisoAuxiliarActivo AndAlso
@@ -380,8 +380,8 @@ Partial Public Class OrderEntry
 
         ' The counter check is skipped only for native delivery notes. ReservarNumero runs on
         ' every path; when the check was skipped, pNumeroDocumento is still 0.
-        If Not AppConfiguration.MotorPOSMenu_Activo() OrElse eTipoDocumentoSerie <> ModTiposTpv.TiposDocumento.AlbaranClientes Then
-            If Not ComprobarContadorSerie(pSerieFacturaAPagos, eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes, pNumeroDocumento) Then
+        If Not AppConfiguration.MotorPOSMenu_Activo() OrElse eTipoDocumentoSerie <> ModTiposTpv.TiposDocumento.Albaran Then
+            If Not ComprobarContadorSerie(pSerieFacturaAPagos, eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran, pNumeroDocumento) Then
                 DeshacerTotalizacion(purd)
                 Return False
             End If
@@ -398,7 +398,7 @@ Partial Public Class OrderEntry
         Dim pAbrirCajon As Boolean = _configuration.Parametros.AbrirCajonDespuesDeCerrar
         Dim pPagoDirecto As Boolean = False
         Dim pFormaPago As DsParametrosTpv.FormasDePagoRow = _configuration.FormaPagoPorDefecto
-        Dim pTipoImpresion As ModTiposTpv.TiposImpresionDocumentos = ModTiposTpv.TiposImpresionDocumentos.Ninguno
+        Dim pTipoImpresion As ModTiposTpv.TiposImpresionDocumentos = ModTiposTpv.TiposImpresionDocumentos.Vacio
 
         ' Internal orders ignore pIdWeb.
         If _orderType = ModTiposTpv.TiposComanda.Interna Then
@@ -413,7 +413,7 @@ Partial Public Class OrderEntry
             If _configuration.ExisteFormaPago(pIdWeb, True) Then
                 pPagoDirecto = True
                 pFormaPago = _configuration.ObtenerFormaPago(pIdWeb, True)
-                pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Ticket
+                pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Cerrar
             Else
                 pPagoDirecto = False
             End If
@@ -430,14 +430,14 @@ Partial Public Class OrderEntry
         ElseIf purd.Cabecera.Regalo AndAlso _orderType <> ModTiposTpv.TiposComanda.Domicilio Then
             pPagoDirecto = True
             pFormaPago = _configuration.FormaPagoEfectivo
-            pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Ticket
+            pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Cerrar
         ElseIf purd.Cabecera.Personal Then
             If _configuration.Parametros.DesactivarPagoDirectoConsumoPersonal Then
                 pPagoDirecto = False
             Else
                 pPagoDirecto = True
                 pFormaPago = _configuration.FormaPagoEfectivo
-                pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Ticket
+                pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Cerrar
             End If
         ElseIf purd.Cabecera.Tipo = 4 Then
             pPagoDirecto = True
@@ -446,9 +446,9 @@ Partial Public Class OrderEntry
         ElseIf _orderType = ModTiposTpv.TiposComanda.Domicilio Then
             If Not esPedidoFacturado OrElse pDistribuidorPagos.ImporteTotal() <= pDistribuidorPagos.ImportePagado() Then
                 pPagoDirecto = True
-                pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Ticket
+                pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Cerrar
             End If
-        ElseIf eTipoDocumentoSerie = ModTiposTpv.TiposDocumento.Ticket AndAlso Not purd.BolDocumIniciado Then
+        ElseIf eTipoDocumentoSerie = ModTiposTpv.TiposDocumento.TicketBarra AndAlso Not purd.BolDocumIniciado Then
             Select Case _configuration.ModoPagosDirectos
                 Case ModTiposTpv.PagosDirectos.Siempre
                     pPagoDirecto = True
@@ -473,7 +473,7 @@ Partial Public Class OrderEntry
                 pFormaPago = _configuration.FormaPagoEfectivo
             End If
             If pPagoDirecto Then
-                pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Ticket
+                pTipoImpresion = ModTiposTpv.TiposImpresionDocumentos.Cerrar
             End If
         End If
 
@@ -496,7 +496,7 @@ Partial Public Class OrderEntry
         ' the payment screen and opens the drawer.
         If purd.BolDocumIniciado AndAlso pDistribuidorPagos.ImporteTotal() = pDistribuidorPagos.ImportePagado() AndAlso
                 (purd.Cabecera.Tipo = 2 OrElse IsHandy) Then
-            pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Ticket
+            pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Cerrar
             pAbrirCajon = True
         ElseIf pPagoDirecto Then
             Dim pImporteCobro As Decimal
@@ -561,8 +561,8 @@ Partial Public Class OrderEntry
 
         ' Stays Ninguno unless the delivery note plus invoice path sets it to Factura. That value
         ' is the invoice flag used below.
-        Dim pCabeceraFactura As New DocumentHeader With {.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Ninguno}
-        Dim pTipoDocumentoFactura As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.Ninguno
+        Dim pCabeceraFactura As New DocumentHeader With {.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Vacio}
+        Dim pTipoDocumentoFactura As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.Indistinto
         Dim pSerieFacturaOriginal As String = ""
         Dim pSerieFacturaFinal As String = ""
         Dim pPagosPendientes As New DsComandas.Comandas_PagosDataTable
@@ -572,24 +572,24 @@ Partial Public Class OrderEntry
         ' are copied into pPagosPendientes here, before MarcarPagosFacturados runs further down.
         ' That copy later pays the invoice and is part of the cash check for the drawer.
         If pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Albaran Then
-            eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
+            eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran
         ElseIf pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Factura AndAlso Not AppConfiguration.MotorPOSMenu_Activo() Then
             pCabeceraFactura = DocumentHeader.Clonar(pVariablesAuxiliaresCalendar)
             CapaUtil.zDatos.CopiarTabla(pPagosPendientes, purd.Lin(9), String.Format("Estado = {0}", 0), "")
             pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Albaran
-            eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
+            eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran
             pCabeceraFactura.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Factura
-            pTipoDocumentoFactura = ModTiposTpv.TiposDocumento.FacturaClientes
+            pTipoDocumentoFactura = ModTiposTpv.TiposDocumento.FacturaMesa
         End If
 
         Dim esAlbaran As Boolean = pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Albaran AndAlso
             Not AppConfiguration.MotorPOSMenu_Activo()
-        Dim esAlbaranNativo As Boolean = AppConfiguration.MotorPOSMenu_Activo() AndAlso eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
+        Dim esAlbaranNativo As Boolean = AppConfiguration.MotorPOSMenu_Activo() AndAlso eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran
         Dim esFacturaNativa As Boolean = AppConfiguration.MotorPOSMenu_Activo() AndAlso
             pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Factura
         ' Anything that is neither a delivery note nor a customer invoice counts as a ticket.
-        Dim esTicket As Boolean = eTipoDocumento <> ModTiposTpv.TiposDocumento.AlbaranClientes AndAlso
-            Not (eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes)
+        Dim esTicket As Boolean = eTipoDocumento <> ModTiposTpv.TiposDocumento.Albaran AndAlso
+            Not (eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaMesa)
         ' In native mode, series are compared only when the print is neither a delivery note nor
         ' an invoice.
         Dim comprobarSeries As Boolean = Not AppConfiguration.MotorPOSMenu_Activo() OrElse
@@ -665,7 +665,7 @@ Partial Public Class OrderEntry
                         (pSeriePublica AndAlso ConfigContext.EsSeriePublica(pListaSeries(0))) OrElse
                         (pSerieBalanza AndAlso ConfigContext.EsSerieBalanza(pListaSeries(0))) OrElse
                         (purd.Cabecera.ComandaFacturada_Weblink AndAlso ConfigContext.ComandasFacturadasWeblink_ComprobarSerieComanda(pListaSeries(0))) Then
-                    eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
+                    eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran
                     esAlbaran = True
                     esAlbaranNativo = False
                     esFacturaNativa = False
@@ -682,7 +682,7 @@ Partial Public Class OrderEntry
                 ' replaces it unless an invoice follows. With an invoice, a payment series
                 ' replaces the invoice series instead.
                 pListaSeries(0) = ConfigContext.ObtenerSerieAlbaran()
-                If pTipoDocumentoFactura <> ModTiposTpv.TiposDocumento.FacturaClientes Then
+                If pTipoDocumentoFactura <> ModTiposTpv.TiposDocumento.FacturaMesa Then
                     Dim pSerieAlbaranPagos As String = pDistribuidorPagos.ObtenerSeriePagos()
                     If pSerieAlbaranPagos <> "" Then
                         pListaSeries(0) = pSerieAlbaranPagos
@@ -695,7 +695,7 @@ Partial Public Class OrderEntry
                         pSerieFacturaFinal = pSerieFacturaPagos
                     End If
                 End If
-            ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+            ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
                 ' Native delivery notes take their series from the customer.
                 pListaSeries(0) = ObtenerSerieAlbaranCliente(pMensajesAuxiliaresCruzado)
             End If
@@ -712,7 +712,7 @@ Partial Public Class OrderEntry
             For Each pSerie As String In pListaSeries
                 Dim pMensajeSerie As String = ""
                 Select Case eTipoDocumento
-                    Case ModTiposTpv.TiposDocumento.Ticket, ModTiposTpv.TiposDocumento.TicketRegalo
+                    Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.TicketRegalo
                         If Not ConfigContext.EsSerieTicket(pSerie) Then
                             pMensajeSerie = String.Format(Traducs.Traducs.Traduc(21946), pSerie)
                         End If
@@ -720,7 +720,7 @@ Partial Public Class OrderEntry
                         If Not ConfigContext.EsSerieFacturaAutomatica(pSerie) Then
                             pMensajeSerie = String.Format(Traducs.Traducs.Traduc(21951), pSerie)
                         End If
-                    Case ModTiposTpv.TiposDocumento.AlbaranClientes
+                    Case ModTiposTpv.TiposDocumento.Albaran
                         If esSeriePagos Then
                             If Not ConfigContext.EsSeriePagos(pSerie) Then
                                 pMensajeSerie = String.Format(Traducs.Traducs.Traduc(22463), pSerie)
@@ -742,7 +742,7 @@ Partial Public Class OrderEntry
                         End If
                 End Select
                 ' The invoice series is checked only when the line series passed.
-                If pMensajeSerie = "" AndAlso pTipoDocumentoFactura = ModTiposTpv.TiposDocumento.FacturaClientes AndAlso
+                If pMensajeSerie = "" AndAlso pTipoDocumentoFactura = ModTiposTpv.TiposDocumento.FacturaMesa AndAlso
                         Not ConfigContext.EsSerieFactura(pSerieFacturaFinal) Then
                     pMensajeSerie = String.Format(Traducs.Traducs.Traduc(21953), pSerieFacturaFinal)
                 End If
@@ -767,7 +767,7 @@ Partial Public Class OrderEntry
                     End If
                 End If
             Next
-            If pTipoDocumentoFactura = ModTiposTpv.TiposDocumento.FacturaClientes Then
+            If pTipoDocumentoFactura = ModTiposTpv.TiposDocumento.FacturaMesa Then
                 If ConfigContext.ObtenerEmpresaSerie(pListaSeries(0)) <> ConfigContext.ObtenerEmpresaSerie(pSerieFacturaFinal) OrElse
                         ConfigContext.ObtenerEjercicioSerie(pListaSeries(0)) <> ConfigContext.ObtenerEjercicioSerie(pSerieFacturaFinal) Then
                     MessageBoxError(String.Format(Traducs.Traducs.Traduc(22065), _configuration.NombreTerminal, pListaSeries(0), pSerieFactura2), False, False)
@@ -786,7 +786,7 @@ Partial Public Class OrderEntry
         End If
 
         If esAlbaran Then
-            If pTipoDocumentoFactura <> ModTiposTpv.TiposDocumento.FacturaClientes Then
+            If pTipoDocumentoFactura <> ModTiposTpv.TiposDocumento.FacturaMesa Then
                 For Each pPagoComanda As DsComandas.Comandas_PagosRow In purd.Lin(9).Select()
                     Dim pFormaPagoComanda As DsParametrosTpv.FormasDePagoRow = _configuration.ObtenerFormaPago(pPagoComanda.Forma_Pago, True)
                     ' Delivery notes accept only payment types 1 and 8 unless the series is
@@ -828,7 +828,7 @@ Partial Public Class OrderEntry
         ' For ordinary delivery notes the totalization is undone first, and the discount and
         ' surcharge checks read the header after that. Remaining adjustments abort. Header notes
         ' must be confirmed (default Yes) and are then cleared.
-        If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+        If eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
             If Not esSerieEspecial Then
                 DeshacerTotalizacion(purd)
                 Dim hayRecargo As Boolean = purd.Cabecera.Recargo_Total <> 0
@@ -909,15 +909,15 @@ Partial Public Class OrderEntry
                 ' for an invoice when IsTransfer is set.
                 eTipoDocumentoSerie = ObtenerTipoDocumentoCliente(pMensajesAuxiliaresCruzado)
                 eTipoDocumento = eTipoDocumentoSerie
-                If pMensajesAuxiliaresCruzado.OriginalDocumentType = ModTiposTpv.TiposDocumento.Ninguno AndAlso
+                If pMensajesAuxiliaresCruzado.OriginalDocumentType = ModTiposTpv.TiposDocumento.Indistinto AndAlso
                         pMensajesAuxiliaresCruzado.TieneDocumentoPendiente(_sessionDate) Then
-                    If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+                    If eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
                         If pMensajesAuxiliaresCruzado.IsRefund Then
                             MessageBoxError(Traducs.Traducs.Traduc(9904) & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(9241), False, False)
                             DeshacerTotalizacion(purd)
                             Return False
                         End If
-                    ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes AndAlso pMensajesAuxiliaresCruzado.IsTransfer Then
+                    ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaMesa AndAlso pMensajesAuxiliaresCruzado.IsTransfer Then
                         MessageBoxError(Traducs.Traducs.Traduc(9905) & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(9241), False, False)
                         DeshacerTotalizacion(purd)
                         Return False
@@ -925,7 +925,7 @@ Partial Public Class OrderEntry
                 End If
                 ' Answering No skips PrepararFacturaAlbaran and continues with the customer
                 ' document type. Only Yes followed by a failed preparation aborts.
-                If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes AndAlso
+                If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaMesa AndAlso
                         MessageBoxPregunta(Traducs.Traducs.Traduc(14323), MessageBoxButtons.YesNo, DialogResult.No) = DialogResult.Yes AndAlso
                         Not PrepararFacturaAlbaran(pVariablesAuxiliaresCalendar, pDetalleTotales, pSerieFactura2, pListaSeries(0), pImporteFactura) Then
                     DeshacerTotalizacion(purd)
@@ -941,7 +941,7 @@ Partial Public Class OrderEntry
         Dim pDatosClientePaso As New PassThroughClientDocument.DatosClienteDePaso(False)
         If purd.Cabecera.Codigo_Cliente = 999999 Then
             Select Case eTipoDocumento
-                Case ModTiposTpv.TiposDocumento.Ticket, ModTiposTpv.TiposDocumento.FacturaSimplificada, ModTiposTpv.TiposDocumento.TicketRegalo
+                Case ModTiposTpv.TiposDocumento.TicketBarra, ModTiposTpv.TiposDocumento.FacturaSimplificada, ModTiposTpv.TiposDocumento.TicketRegalo
                     Dim pSolicitudCliente As ClientPassHandler = _clientDataRequested
                     If pSolicitudCliente IsNot Nothing Then
                         pSolicitudCliente.Invoke(False, pDatosClientePaso)
@@ -982,12 +982,12 @@ Partial Public Class OrderEntry
         ' DocumentoVenta is never passed to Grabar, yet it is still stored so the loops below run
         ' once per series.
         Dim esDocumentoGestion As Boolean = AppConfiguration.MotorPOSMenu_Activo() AndAlso
-            (eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes OrElse eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes) AndAlso
+            (eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran OrElse eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaMesa) AndAlso
             Not esAlbaran
         ' Payments are marked as invoiced when a non-native delivery note is followed by an
         ' invoice, and for native delivery notes.
-        If (esAlbaran AndAlso pTipoDocumentoFactura = ModTiposTpv.TiposDocumento.FacturaClientes) OrElse
-                (AppConfiguration.MotorPOSMenu_Activo() AndAlso eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes AndAlso Not esAlbaran) Then
+        If (esAlbaran AndAlso pTipoDocumentoFactura = ModTiposTpv.TiposDocumento.FacturaMesa) OrElse
+                (AppConfiguration.MotorPOSMenu_Activo() AndAlso eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran AndAlso Not esAlbaran) Then
             purd.MarcarPagosFacturados()
         End If
 
@@ -1015,7 +1015,7 @@ Partial Public Class OrderEntry
         For Each pComandaSerie As (String, Order2) In pComandasPorSerie
             Dim pNumero As Decimal = 0
             If Not esDocumentoGestion Then
-                If Not ObtenerSiguienteNumero(pComandaSerie.Item1, eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes, pNumero, pNuevaSerie, False) Then
+                If Not ObtenerSiguienteNumero(pComandaSerie.Item1, eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran, pNumero, pNuevaSerie, False) Then
                     Return False
                 End If
             Else
@@ -1048,7 +1048,7 @@ Partial Public Class OrderEntry
                 ' a message. eTipoDocumento is then downgraded to AlbaranClientes, so the
                 ' notifications, printing and totals that follow treat the sale as a delivery
                 ' note.
-                If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes OrElse eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
+                If eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran OrElse eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaMesa Then
                     If SeriesChecker.SerieBloqueada(pComandaSerie.Item1, SeriesChecker.TipoDoc.Albaranes) Then
                         MessageBoxError(Traducs.Traducs.Traduc(14516), False, False)
                         Return False
@@ -1059,17 +1059,17 @@ Partial Public Class OrderEntry
                         Return False
                     End If
                 End If
-                If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
+                If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaMesa Then
                     If SeriesChecker.SerieBloqueada(pComandaSerie.Item1, SeriesChecker.TipoDoc.Facturas) Then
                         MessageBoxError(Traducs.Traducs.Traduc(14522) &
                                         String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.Albaran.Serie, MantenimientoAlbaran.Albaran.Num_Albaran), False, False)
-                        eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
+                        eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran
                     Else
                         Dim pErrorFactura As String = MantenimientoAlbaran.Facturar(_sessionDate, pFacturaNativa, TerminalNumber, pImporteFactura)
                         If pErrorFactura <> "" Then
                             MessageBoxError(Traducs.Traducs.Traduc(9905) & vbCrLf & pErrorFactura & vbCrLf &
                                             String.Format(Traducs.Traducs.Traduc(20452), MantenimientoAlbaran.Albaran.Serie, MantenimientoAlbaran.Albaran.Num_Albaran), False, False)
-                            eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes
+                            eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran
                         End If
                     End If
                 End If
@@ -1127,7 +1127,7 @@ Partial Public Class OrderEntry
             End If
             ' Loyalty is skipped for delivery notes and native documents. An external provider
             ' needs a client id.
-            If eTipoDocumento <> ModTiposTpv.TiposDocumento.AlbaranClientes AndAlso Not esDocumentoGestion Then
+            If eTipoDocumento <> ModTiposTpv.TiposDocumento.Albaran AndAlso Not esDocumentoGestion Then
                 If _configuration.LoyaltyActivo Then
                     If Loyalty.ProviderKind = LoyaltyProviderBase.ProviderMode.Externo Then
                         If Loyalty.Settings IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(pDoc.Item2.Cabecera.LoyaltyClientId) Then
@@ -1213,7 +1213,7 @@ Partial Public Class OrderEntry
 
             pDoc.Item2.Cabecera.CadenaBalanzaRENVEREL = ""
             If EsBalanzaEmisora Then
-                If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes OrElse eTipoDocumento = ModTiposTpv.TiposDocumento.Ticket Then
+                If eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran OrElse eTipoDocumento = ModTiposTpv.TiposDocumento.TicketBarra Then
                     ' Built as the prefix, then the number padded to 6, then the terminal padded
                     ' to 6, then "0". Example: prefix 2, number 123, terminal 4 gives
                     ' "20001230000040".
@@ -1291,7 +1291,7 @@ Partial Public Class OrderEntry
             ' Delivery notes register the total and the collected amount. Other documents charge
             ' the unpaid part. Example: total 80 with 50 collected charges 30.
             If pMensajesAuxiliaresCruzado.IsEnabled AndAlso Not esDocumentoGestion Then
-                If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+                If eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
                     pMensajesAuxiliaresCruzado.RegistrarAlbaran(pDocVenta.Item2.Cabecera.Total_Documento, _sessionDate, pDocVenta.Item2.ImporteCobrado)
                 Else
                     pMensajesAuxiliaresCruzado.RegistrarCargo(pDocVenta.Item2.Cabecera.Total_Documento - pDocVenta.Item2.ImporteCobrado, _sessionDate)
@@ -1305,7 +1305,7 @@ Partial Public Class OrderEntry
             ' For the non-native delivery note plus invoice path, the delivery-note header is
             ' copied into a one-row table and invoiced with the pending payments copied earlier.
             If Not esDocumentoGestion AndAlso pCabeceraFactura.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Factura AndAlso
-                    eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+                    eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
                 Dim pFacturador As New DeliveryNoteInvoicer
                 Dim pCabeceras As New DsDocumentos.Documentos_CabeceraDataTable
                 Dim pCabeceraCopia As DsDocumentos.Documentos_CabeceraRow = pCabeceras.NewDocumentos_CabeceraRow()
@@ -1367,12 +1367,12 @@ Partial Public Class OrderEntry
             If Not esDocumentoGestion Then
                 ' The invoice path reports the invoice series and number instead of the delivery
                 ' note.
-                If pTipoDocumentoFactura <> ModTiposTpv.TiposDocumento.FacturaClientes Then
+                If pTipoDocumentoFactura <> ModTiposTpv.TiposDocumento.FacturaMesa Then
                     _lastSale._documentType = eTipoDocumento
                     _lastSale._series = pDocVenta.Item2.Cabecera.Serie
                     _lastSale._number = CInt(pDocVenta.Item2.Cabecera.Numero)
                 Else
-                    _lastSale._documentType = ModTiposTpv.TiposDocumento.FacturaClientes
+                    _lastSale._documentType = ModTiposTpv.TiposDocumento.FacturaMesa
                     _lastSale._series = pSerieFacturaFinal
                     _lastSale._number = CInt(pNumeroFactura)
                 End If
@@ -1385,7 +1385,7 @@ Partial Public Class OrderEntry
                 If pAvisoNumero IsNot Nothing Then
                     pAvisoNumero.Invoke(_lastSale._series, _lastSale._number, _lastSale._net)
                 End If
-            ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+            ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
                 Dim pAvisoAlbaran As DocumentNumberedHandler = _saleLineAdded
                 If pAvisoAlbaran IsNot Nothing Then
                     pAvisoAlbaran.Invoke(MantenimientoAlbaran.Albaran.Serie, CInt(MantenimientoAlbaran.Albaran.Num_Albaran), pDocVenta.Item2.Cabecera.Total_Con_Propina)
@@ -1423,12 +1423,12 @@ Partial Public Class OrderEntry
                     ImprimirDocumento(pDocVenta.Item2, pImpresion, pImporteImpresion, True, False, False, False, False)
                     ' TicketYRegalo adds a gift copy. Voucher copies print only for ticket
                     ' formats.
-                    If pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.TicketYRegalo Then
+                    If pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.TicketRegalo Then
                         ImprimirCopia(pDocVenta.Item2, True, False, False, True, False, False, False)
                     End If
                     If _configuration.DebeImprimirVale(pDocVenta.Item2, pDocVenta.Item2.Cabecera.Hora_Cierre) Then
-                        If pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Ticket OrElse
-                                pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.TicketYRegalo Then
+                        If pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Cerrar OrElse
+                                pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.TicketRegalo Then
                             ImprimirCopia(pDocVenta.Item2, True, False, False, False, False, True, False)
                         End If
                     End If
@@ -1438,9 +1438,9 @@ Partial Public Class OrderEntry
                     ImprimirDocumento(pDocVenta.Item2, pImpresion, pImporteImpresion, True, False, False, False, True)
                 End If
             Else
-                If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+                If eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
                     ImprimirAlbaran(MantenimientoAlbaran)
-                ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
+                ElseIf eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaMesa Then
                     Dim pNumFacturaImpresion As Integer = MantenimientoAlbaran.ObtenerNumeroFactura()
                     ImprimirFactura(pFacturaNativa, pNumFacturaImpresion)
                 End If
@@ -1534,10 +1534,10 @@ Partial Public Class OrderEntry
                         pBultos = pDocVenta.Item2.Cabecera.Numero_Articulos
                     End If
                 Else
-                    If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+                    If eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
                         pTotalVenta = MantenimientoAlbaran.Albaran.Total_Albaran
                     End If
-                    If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaClientes Then
+                    If eTipoDocumento = ModTiposTpv.TiposDocumento.FacturaMesa Then
                         pTotalVenta = pFacturaNativa.Cabecera.Total_Factura
                     End If
                     pEntregado = pDistribuidorPagos.ImporteEntregado
@@ -1592,7 +1592,7 @@ Partial Public Class OrderEntry
                 pSerieDocumento = pDocVenta.Item2.Cabecera.Serie
                 pNumDocumento = pDocVenta.Item2.Cabecera.Numero
             Else
-                If eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes Then
+                If eTipoDocumento = ModTiposTpv.TiposDocumento.Albaran Then
                     pNumeroDocumentoFinal = "AL " & MantenimientoAlbaran.Albaran.Serie & "-" & MantenimientoAlbaran.Albaran.Num_Albaran.ToString()
                 Else
                     pNumeroDocumentoFinal = "FR " & pFacturaNativa.Cabecera.Serie & "-" & pFacturaNativa.Cabecera.Num_Factura.ToString()

@@ -75,7 +75,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If CountSpecialPayments(TiposFPEspeciales.Cheque, documento, 0D) > 0 Then
+        If CountSpecialPayments(TiposFPEspeciales.ChequeRegalo, documento, 0D) > 0 Then
             MessageBoxError(Traduc(9327), False, False)
             Return False
         End If
@@ -124,7 +124,7 @@ Partial Public Class OrderEntry
         ' impPagoTarjeta starts at zero, and the card balance update after generation runs only if
         ' this call leaves it nonzero. estadoTarjeta and impAplicar are passed to the card handler
         ' and to that same update.
-        If CountSpecialPayments(TiposFPEspeciales.Visa, documento, impPagoTarjeta) <> 0 Then
+        If CountSpecialPayments(TiposFPEspeciales.PasarelaDePago, documento, impPagoTarjeta) <> 0 Then
 
             If zClsAplicacion.EstoyDesconectado Then
                 MessageBoxError(Traduc(9332), False, False)
@@ -177,9 +177,9 @@ Partial Public Class OrderEntry
             If perchas.Count > 0 Then
                 Dim PerchaMsg As String
                 Select Case tipoDocumento
-                    Case TiposDocumento.Factura
+                    Case TiposDocumento.FacturaMesa
                         PerchaMsg = Traduc(9306)
-                    Case TiposDocumento.Tiquet, TiposDocumento.RegistroCaja
+                    Case TiposDocumento.TicketBarra, TiposDocumento.RegistroCaja
                         PerchaMsg = Traduc(9304)
                     Case Else
                         PerchaMsg = Traduc(9309)
@@ -384,7 +384,7 @@ Partial Public Class OrderEntry
         ' entries print only if the terminal prints tickets or the user agrees (default No). Other
         ' types always print.
         If Not (AppConfig.enj.atff And abono.guc.Total_Con_Propina = 0) Then
-            If tipoAbono = TiposDocumento.Tiquet OrElse tipoAbono = TiposDocumento.RegistroCaja Then
+            If tipoAbono = TiposDocumento.TicketBarra OrElse tipoAbono = TiposDocumento.RegistroCaja Then
                 If _configuration.TerminalSettings.Imprimir_Ticket OrElse MessageBoxPregunta(Traduc(13257), MessageBoxButtons.YesNo, DialogResult.No) = DialogResult.Yes Then
                     PrintDocument(abono, True, False, False, False, False, False, False)
                 End If
@@ -464,7 +464,7 @@ Partial Public Class OrderEntry
 
         ' Documents other than tickets and cash register entries can be redistributed only when
         ' they have no customer.
-        If documento.guc.Tipo <> TiposDocumento.Tiquet AndAlso documento.guc.Tipo <> TiposDocumento.RegistroCaja AndAlso documento.guc.Codigo_Cliente <> 0 Then
+        If documento.guc.Tipo <> TiposDocumento.TicketBarra AndAlso documento.guc.Tipo <> TiposDocumento.RegistroCaja AndAlso documento.guc.Codigo_Cliente <> 0 Then
             MessageBoxError(Traduc(9413), False, False)
             Return False
         End If
@@ -484,7 +484,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If CountSpecialPayments(TiposFPEspeciales.Cheque, documento, 0D) > 0 Then
+        If CountSpecialPayments(TiposFPEspeciales.ChequeRegalo, documento, 0D) > 0 Then
             MessageBoxError(Traduc(9415), False, False)
             Return False
         End If
@@ -509,7 +509,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If CountSpecialPayments(TiposFPEspeciales.Visa, documento, 0D) > 0 AndAlso zClsAplicacion.EstoyDesconectado Then
+        If CountSpecialPayments(TiposFPEspeciales.PasarelaDePago, documento, 0D) > 0 AndAlso zClsAplicacion.EstoyDesconectado Then
             MessageBoxError(Traduc(9419), False, False)
             Return False
         End If
@@ -601,14 +601,14 @@ Partial Public Class OrderEntry
             Dim vale As New VoucherPayment()
             Dim tipoEspecial As TiposFPEspeciales = _configuration.rlb(pago.Forma_Pago, True)
             Select Case tipoEspecial
-                Case TiposFPEspeciales.Visa
+                Case TiposFPEspeciales.PasarelaDePago
                     CardPaymentService.ajyv(pago.MetaInfo, documento.guc.Serie, documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha)
                     ' Saldo_Tarjeta was zeroed before the loop, so the first Visa payment sets the
                     ' card balance and later ones leave it alone.
                     If documento.guc.Saldo_Tarjeta = 0 Then
                         documento.guc.Saldo_Tarjeta = CardPaymentService.ajyy(pago.MetaInfo)
                     End If
-                Case TiposFPEspeciales.Cheque
+                Case TiposFPEspeciales.ChequeRegalo
                     vale = VoucherPayment.rts(pago.MetaInfo)
                     If vale.HayDatos() Then
                         vale.rtt(documento.guc.Tipo, documento.guc.Numero, documento.guc.Terminal, documento.guc.Fecha, documento.guc.Serie)
@@ -633,7 +633,7 @@ Partial Public Class OrderEntry
                     End If
                 ' Documents with a room number were refused at the start, so the first room charge
                 ' payment supplies the room that ChargeRoom uses after saving.
-                Case TiposFPEspeciales.CargoHabitacion
+                Case TiposFPEspeciales.TraspasoHotel
                     If String.IsNullOrEmpty(documento.guc.Num_Habitacion_Hotel) Then
                         documento.guc.Num_Habitacion_Hotel = CapaDatosProcesos.Tpv.Cobros.MetaInfoCobro.bkcf(pago.MetaInfo).Item1
                     End If

@@ -374,7 +374,7 @@ Partial Public Class OrderEntry
 
             ' The Mixto working system needs at least one row from rme. The error message differs
             ' between handy and fixed terminals.
-            If _configuration.rme(LinePrices).Rows.Count <= 0 AndAlso _configuration.rgc(IsHandy) = ModTiposTpv.SistemasDeTrabajo.Mixto Then
+            If _configuration.rme(LinePrices).Rows.Count <= 0 AndAlso _configuration.rgc(IsHandy) = ModTiposTpv.SistemasDeTrabajo.BarraMesas Then
                 HasError = True
                 If IsHandy Then
                     ErrorMessage = Traducs.Traducs.Traduc(9106)

@@ -140,7 +140,7 @@ Partial Public Class OrderEntry
                 tipoDesglose = TiposDesgloseComandas.TRATAMIENTO
             Else
                 codigoDesglose = 0
-                tipoDesglose = TiposDesgloseComandas.NORMAL
+                tipoDesglose = TiposDesgloseComandas.SinDesglose
             End If
             If profileArticle.Articulo_Con_Puntos Then
                 puntosExtra = profileArticle.Puntos_Extras
@@ -192,7 +192,7 @@ Partial Public Class OrderEntry
                 tipoDesglose = TiposDesgloseComandas.PACK
             Else
                 codigoDesglose = 0
-                tipoDesglose = TiposDesgloseComandas.NORMAL
+                tipoDesglose = TiposDesgloseComandas.SinDesglose
             End If
             If article.Es_Articulo_Con_Puntos Then
                 puntosExtra = article.Puntos_Extra

@@ -208,7 +208,7 @@ Partial Public Class OrderLineBuilder
                     TipoDesglose = CapaUtil.ModTiposTpv.TiposDesgloseComandas.Pack
                 Else
                     CodigoDesglose = 0
-                    TipoDesglose = CapaUtil.ModTiposTpv.TiposDesgloseComandas.Ninguno
+                    TipoDesglose = CapaUtil.ModTiposTpv.TiposDesgloseComandas.SinDesglose
                 End If
 
                 ' Points fields are zeroed unless the source is flagged for points, so stale
@@ -317,7 +317,7 @@ Partial Public Class OrderLineBuilder
                     TipoDesglose = CapaUtil.ModTiposTpv.TiposDesgloseComandas.Pack
                 Else
                     CodigoDesglose = 0
-                    TipoDesglose = CapaUtil.ModTiposTpv.TiposDesgloseComandas.Ninguno
+                    TipoDesglose = CapaUtil.ModTiposTpv.TiposDesgloseComandas.SinDesglose
                 End If
 
                 If .Es_Articulo_Con_Puntos Then

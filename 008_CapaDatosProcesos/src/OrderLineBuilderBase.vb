@@ -268,7 +268,7 @@ Partial Public MustInherit Class OrderLineBuilderBase
                 linComa.RegimenIvaForzado = pstRowArt.RegimenIvaForzado
             End If
             ' In ticket-base VAT mode, the ticket's VAT code and rate replace the article's VAT.
-            If GetVatMode() = CapaUtil.ModTiposTpv.ModosTrabajoIVA.BaseImponibleTicket Then 'Base imponible del ticket
+            If GetVatMode() = CapaUtil.ModTiposTpv.ModosTrabajoIVA.IVAGeneral Then 'Base imponible del ticket
                 linComa.Codigo_IVA = GetTicketVatCode()
                 linComa.IVA = GetTicketVatRate()
             End If

@@ -103,7 +103,7 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
     End If
 
     ' Simplified VAT replaces the VAT code and rate taken from either row.
-    If ModoTrabajoIVA(TComanda, IvaForzado) = CapaUtil.ModTiposTpv.ModosTrabajoIVA.IVASimplificado Then
+    If ModoTrabajoIVA(TComanda, IvaForzado) = CapaUtil.ModTiposTpv.ModosTrabajoIVA.IVAGeneral Then
       RL.Codigo_IVA = Codigo_IVA_Simplificado(TComanda, IvaForzado)
       RL.IVA = IVA_Simplificado(TComanda, IvaForzado)
     End If

@@ -992,13 +992,13 @@ Partial Public Class PackageImporter
         If Me.akqo(objLinea) Then
 
             Mensaje = String.Format("{0}|{1}|Error ixverenndo albarán. Serie: {0} Numero: {1}. Albarán {1} ya existente.Se descartará", objLinea.Serie, objLinea.Num_Albaran)
-            objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+            objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
             Return True
 
         ElseIf CustomerMaintenance.FindCustomers(objLinea.Codigo_Cliente, False, False).Length = 0 AndAlso objLinea.Codigo_Cliente <> 0 Then
 
             Mensaje = String.Format("{0}|{1}|Error ixverenndo albaran. Serie: {0} Numero: {1}. Cliente {2} inexistente", objLinea.Serie, objLinea.Num_Albaran, objLinea.Codigo_Cliente)
-            objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+            objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
             Return True
 
         Else
@@ -1011,10 +1011,10 @@ Partial Public Class PackageImporter
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
                                         objLinea.Forma_Pago)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 If vcderivaRepo.Length > 0 Then
                     Mensaje = String.Format("{0}|{1}|Imposible crear forma de pago. Serie: {0} Numero: {1}. Forma de Pago {2} inexistente.{3}", objLinea.Serie, objLinea.Num_Albaran, objLinea.Forma_Pago, vcderivaRepo)
-                    objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                    objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                     Return True
                 End If
             End If
@@ -1025,13 +1025,13 @@ Partial Public Class PackageImporter
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
                                         objLinea.Representante)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 If vcderivaRepo.Length > 0 Then
                     Mensaje = String.Format("{0}|{1}|Representante inexistente. Serie: {0} Numero: {1}. Representante {2} inexistente.",
                                             objLinea.Serie,
                                             objLinea.Num_Albaran,
                                             objLinea.Representante)
-                    objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                    objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                     Return True
                 End If
             End If
@@ -1042,13 +1042,13 @@ Partial Public Class PackageImporter
                                         objLinea.Serie,
                                         objLinea.Num_Albaran,
                                         objLinea.Agencia_Transporte)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 If vcderivaRepo.Length > 0 Then
                     Mensaje = String.Format("{0}|{1}|Agencia de Transporte inexistente. Serie: {0} Numero: {1}. Representante {2} inexistente.",
                                             objLinea.Serie,
                                             objLinea.Num_Albaran,
                                             objLinea.Agencia_Transporte)
-                    objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                    objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                     Return True
                 End If
             End If
@@ -1059,7 +1059,7 @@ Partial Public Class PackageImporter
                                             objLinea.Serie,
                                             objLinea.Num_Albaran,
                                             objLinea.Almacen)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
             ElseIf Me.akqh(objLinea.Base1, objLinea.Porcen_Iva1, objLinea.Porcen_Rec1) = False Then
@@ -1070,7 +1070,7 @@ Partial Public Class PackageImporter
                                         objLinea.Num_Albaran,
                                         objLinea.Porcen_Iva1,
                                         objLinea.Porcen_Rec1)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
             ElseIf Me.akqh(objLinea.Base2, objLinea.Porcen_Iva2, objLinea.Porcen_Rec2) = False Then
@@ -1079,7 +1079,7 @@ Partial Public Class PackageImporter
                                         objLinea.Num_Albaran,
                                         objLinea.Porcen_Iva2,
                                         objLinea.Porcen_Rec2)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
             ElseIf Me.akqh(objLinea.Base3, objLinea.Porcen_Iva3, objLinea.Porcen_Rec3) = False Then
@@ -1088,7 +1088,7 @@ Partial Public Class PackageImporter
                                         objLinea.Num_Albaran,
                                         objLinea.Porcen_Iva3,
                                         objLinea.Porcen_Rec3)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
             ElseIf Me.akqh(objLinea.Base4, objLinea.Porcen_Iva4, objLinea.Porcen_Rec4) = False Then
@@ -1097,7 +1097,7 @@ Partial Public Class PackageImporter
                                         objLinea.Num_Albaran,
                                         objLinea.Porcen_Iva4,
                                         objLinea.Porcen_Rec4)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
             ElseIf Me.akqh(objLinea.Base5, objLinea.Porcen_Iva5, objLinea.Porcen_Rec5) = False Then
@@ -1106,7 +1106,7 @@ Partial Public Class PackageImporter
                                         objLinea.Num_Albaran,
                                         objLinea.Porcen_Iva5,
                                         objLinea.Porcen_Rec5)
-                objLog.ahpu(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
+                objLog.WriteLog(CapaUtil.zClsAplicacion.Rutas.Logs, Mensaje, 2, 1, 0, objFinComunConsola)
                 Return True
 
             Else

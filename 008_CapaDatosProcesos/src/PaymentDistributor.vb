@@ -136,7 +136,7 @@ Partial Public Class PaymentDistributor
 
             ' A zero or negative amount on a ticket with a positive total is refused unless
             ' configured, except for Vale_Compra.
-            If TotalAmount() > Decimal.Zero AndAlso importe <= Decimal.Zero AndAlso Not AppConfiguration.AllowZeroPayment() AndAlso Not lFormaPago.SpecialType = CapaUtil.ModTiposTpv.TiposFPEspeciales.Vale_Compra Then
+            If TotalAmount() > Decimal.Zero AndAlso importe <= Decimal.Zero AndAlso Not AppConfiguration.AllowZeroPayment() AndAlso Not lFormaPago.SpecialType = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValeRecibido Then
                 Return New List(Of PaymentLine) From {New PaymentLine() With {.Amount = formaPago, .Discount = importe, .IsPaid = False, .Code = Traducs.Traducs.Traduc(13771)}}
             End If
 

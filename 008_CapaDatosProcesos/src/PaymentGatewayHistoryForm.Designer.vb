@@ -150,7 +150,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.TotalValueLabel.TabIndex = 13
         Me.TotalValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalValueLabel.Value = Nothing
-        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.TotalValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.TotalValueLabel.VerMoneda = True
         '
@@ -165,7 +165,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.SalesValueLabel.TabIndex = 12
         Me.SalesValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.SalesValueLabel.Value = Nothing
-        Me.SalesValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.SalesValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.SalesValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.SalesValueLabel.VerMoneda = True
         '
@@ -180,7 +180,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.ReturnsValueLabel.TabIndex = 11
         Me.ReturnsValueLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ReturnsValueLabel.Value = Nothing
-        Me.ReturnsValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.ReturnsValueLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ReturnsValueLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.ReturnsValueLabel.VerMoneda = True
         '
@@ -274,7 +274,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.EndButton.BackColor = System.Drawing.Color.Transparent
         Me.EndButton.ConHover = True
         Me.EndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Icono
+        Me.EndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.EndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.EndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Fin
         Me.EndButton.Image = Nothing
@@ -294,7 +294,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.DownButton.BackColor = System.Drawing.Color.Transparent
         Me.DownButton.ConHover = True
         Me.DownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Icono
+        Me.DownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.DownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Abajo
         Me.DownButton.Image = Nothing
@@ -314,7 +314,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.HomeButton.BackColor = System.Drawing.Color.Transparent
         Me.HomeButton.ConHover = True
         Me.HomeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Icono
+        Me.HomeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.HomeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HomeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Inicio
         Me.HomeButton.Image = Nothing
@@ -334,7 +334,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.UpButton.BackColor = System.Drawing.Color.Transparent
         Me.UpButton.ConHover = True
         Me.UpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Icono
+        Me.UpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.UpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.UpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Arriba
         Me.UpButton.Image = Nothing
@@ -590,7 +590,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.EndDateLabel.Text = "09/03/2010"
         Me.EndDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.EndDateLabel.Value = New Date(2010, 3, 9, 0, 0, 0, 0)
-        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Fecha
+        Me.EndDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.EndDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'EndDateCaptionLabel
@@ -628,7 +628,7 @@ Partial Class PaymentGatewayHistoryForm
         Me.StartDateLabel.Text = "09/03/2010"
         Me.StartDateLabel.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.StartDateLabel.Value = New Date(2010, 3, 9, 0, 0, 0, 0)
-        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Fecha
+        Me.StartDateLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Basico
         Me.StartDateLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'StartDateCaptionLabel

@@ -64,7 +64,7 @@ Partial Public Class PaymentMethodListing
 
         If ParametroSQL("OpcionListar") = "'G'" Then
 
-            Dim Condicion As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+            Dim Condicion As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
             If Condicion.Trim = "()" Then Condicion = " (Terminal = 0) "
 
             If ParametroSQL("Turno") = "'T'" Then
@@ -303,7 +303,7 @@ Partial Public Class PaymentMethodListing
             If Empleado = 0 Then
 
                 oImp.EscribirTexto(Par.Ralla)
-                StrWork1 = zFormatStr.sDecimal(DrCab.Empleado_Cierre, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
+                StrWork1 = zFormatStr.sDecimal(DrCab.Empleado_Cierre, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
                 StrWork2 = zFormatStr.sString(EmployeeMaintenance.blej(DrCab.Empleado_Cierre), 30, zFormatStr.TipoAlineado.Izquierda)
                 oImp.EscribirTexto(StrWork1 & " " & StrWork2)
                 oImp.EscribirTexto(Par.Ralla)
@@ -318,19 +318,19 @@ Partial Public Class PaymentMethodListing
                 For Each DrFp In azbj
                     ' Payment rows are matched on their Terminal column against the employee code.
                     If DrFp.Terminal = Empleado Then
-                        StrWork1 = zFormatStr.sDecimal(DrFp.NumericoInt1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 5, zFormatStr.TipoAlineado.Derecha)
-                        StrWork2 = zFormatStr.sDecimal(DrFp.Numerico1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        StrWork1 = zFormatStr.sDecimal(DrFp.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 5, zFormatStr.TipoAlineado.Derecha)
+                        StrWork2 = zFormatStr.sDecimal(DrFp.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         StrWork3 = zFormatStr.sString(DrFp.Cadena1, 15, zFormatStr.TipoAlineado.Izquierda)
-                        Dim StrWork4 As String = zFormatStr.sDecimal(DrFp.Numerico2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Dim StrWork4 As String = zFormatStr.sDecimal(DrFp.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         oImp.EscribirTexto("(" & StrWork1 & ") " & StrWork2 & " " & StrWork3 & " " & StrWork4)
                     End If
                 Next
                 oImp.EscribirTexto(" ")
                 StrWork1 = zFormatStr.sString(Traducs.Traducs.Traduc(5887), 20, zFormatStr.TipoAlineado.Izquierda)
-                StrWork2 = zFormatStr.sDecimal(NumeroDoc, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                StrWork2 = zFormatStr.sDecimal(NumeroDoc, zFormatStr.TipoDecimales.Basico, 0, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 oImp.EscribirTexto(StrWork1 & " " & StrWork2)
                 StrWork1 = zFormatStr.sString(Traducs.Traducs.Traduc(5888), 20, zFormatStr.TipoAlineado.Izquierda)
-                StrWork2 = zFormatStr.sDecimal(DecTotalEmp, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                StrWork2 = zFormatStr.sDecimal(DecTotalEmp, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 oImp.EscribirTexto(StrWork1 & " " & StrWork2)
                 oImp.EscribirTexto(Par.Ralla)
                 ' The counters restart for the employee that starts at this row.
@@ -338,7 +338,7 @@ Partial Public Class PaymentMethodListing
                 DecTotalEmp = 0
 
                 ' Pintamos el vendedor
-                StrWork1 = zFormatStr.sDecimal(DrCab.Empleado_Cierre, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
+                StrWork1 = zFormatStr.sDecimal(DrCab.Empleado_Cierre, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
                 StrWork2 = zFormatStr.sString(EmployeeMaintenance.blej(DrCab.Empleado_Cierre), 30, zFormatStr.TipoAlineado.Izquierda)
                 oImp.EscribirTexto(StrWork1 & " " & StrWork2)
                 oImp.EscribirTexto(Par.Ralla)
@@ -357,19 +357,19 @@ Partial Public Class PaymentMethodListing
             ' block is printed, only the header and footer.
             For Each DrFp In azbj
                 If DrFp.Terminal = Empleado Then
-                    StrWork1 = zFormatStr.sDecimal(DrFp.NumericoInt1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 5, zFormatStr.TipoAlineado.Derecha)
-                    StrWork2 = zFormatStr.sDecimal(DrFp.Numerico1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                    StrWork1 = zFormatStr.sDecimal(DrFp.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 5, zFormatStr.TipoAlineado.Derecha)
+                    StrWork2 = zFormatStr.sDecimal(DrFp.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                     StrWork3 = zFormatStr.sString(DrFp.Cadena1, 15, zFormatStr.TipoAlineado.Izquierda)
-                    Dim StrWork4 As String = zFormatStr.sDecimal(DrFp.Numerico2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Dim StrWork4 As String = zFormatStr.sDecimal(DrFp.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     oImp.EscribirTexto("(" & StrWork1 & ") " & StrWork2 & " " & StrWork3 & " " & StrWork4)
                 End If
             Next
             oImp.EscribirTexto(" ")
             StrWork1 = zFormatStr.sString(Traducs.Traducs.Traduc(5887), 20, zFormatStr.TipoAlineado.Izquierda)
-            StrWork2 = zFormatStr.sDecimal(NumeroDoc, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+            StrWork2 = zFormatStr.sDecimal(NumeroDoc, zFormatStr.TipoDecimales.Basico, 0, True, False, 10, zFormatStr.TipoAlineado.Derecha)
             oImp.EscribirTexto(StrWork1 & " " & StrWork2)
             StrWork1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-            StrWork2 = zFormatStr.sDecimal(DecTotalEmp, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+            StrWork2 = zFormatStr.sDecimal(DecTotalEmp, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
             oImp.EscribirTexto(StrWork1 & " " & StrWork2)
             NumeroDoc = 0
             DecTotalEmp = 0

@@ -117,7 +117,7 @@ Partial Class PaymentResultForm
         AmountLabel.Text = "350,00 €"
         AmountLabel.TextAlign = ContentAlignment.MiddleRight
         AmountLabel.Value = New Decimal(New Integer() {35000, 0, 0, 131072})
-        AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         AmountLabel.VerFechaLimite = New Date(0L)
         AmountLabel.VerMoneda = True
         '
@@ -196,7 +196,7 @@ Partial Class PaymentResultForm
         ManualButton.TabIndex = 57
         ManualButton.Text = "Manual"
         ManualButton.TextAlign = ContentAlignment.MiddleCenter
-        ManualButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        ManualButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'RefundButton
         '
@@ -215,7 +215,7 @@ Partial Class PaymentResultForm
         RefundButton.TabIndex = 117
         RefundButton.Text = "Devolución"
         RefundButton.TextAlign = ContentAlignment.MiddleCenter
-        RefundButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        RefundButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         RefundButton.Visible = False
         '
         'ReprintButton
@@ -234,7 +234,7 @@ Partial Class PaymentResultForm
         ReprintButton.TabIndex = 58
         ReprintButton.Text = "Reimprimir"
         ReprintButton.TextAlign = ContentAlignment.MiddleCenter
-        ReprintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Generico
+        ReprintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         ReprintButton.Visible = False
         '
         'FormTpvePOMo

@@ -131,7 +131,7 @@ Partial Class PluDepartmentSelectionForm
         Me.ButtonDepartmentDown.TabIndex = 68
         Me.ButtonDepartmentDown.Text = Nothing
         Me.ButtonDepartmentDown.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonDepartmentDown.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCursorAbajo
+        Me.ButtonDepartmentDown.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ButtonDepartmentUp
         '
@@ -151,7 +151,7 @@ Partial Class PluDepartmentSelectionForm
         Me.ButtonDepartmentUp.TabIndex = 67
         Me.ButtonDepartmentUp.Text = Nothing
         Me.ButtonDepartmentUp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonDepartmentUp.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCursorArriba
+        Me.ButtonDepartmentUp.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'PanelArticles
         '
@@ -221,7 +221,7 @@ Partial Class PluDepartmentSelectionForm
         Me.ButtonArticleDown.TabIndex = 70
         Me.ButtonArticleDown.Text = Nothing
         Me.ButtonArticleDown.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonArticleDown.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCursorAbajo
+        Me.ButtonArticleDown.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ButtonArticleUp
         '
@@ -241,7 +241,7 @@ Partial Class PluDepartmentSelectionForm
         Me.ButtonArticleUp.TabIndex = 69
         Me.ButtonArticleUp.Text = Nothing
         Me.ButtonArticleUp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonArticleUp.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCursorArriba
+        Me.ButtonArticleUp.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'ButtonSearchExtended
         '
@@ -295,7 +295,7 @@ Partial Class PluDepartmentSelectionForm
         Me.ButtonExit.TabIndex = 72
         Me.ButtonExit.Text = "Salir"
         Me.ButtonExit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonCerrar
+        Me.ButtonExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'ButtonAccept
         '
@@ -313,7 +313,7 @@ Partial Class PluDepartmentSelectionForm
         Me.ButtonAccept.TabIndex = 71
         Me.ButtonAccept.Text = "Aceptar"
         Me.ButtonAccept.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonAccept.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonEnter
+        Me.ButtonAccept.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'FormTpvBuscarPlus
         '

@@ -9,7 +9,7 @@ Public Class PriceUpdater
                                ByVal pQueArticulos As Decimal(), _
                                ByVal pActualizarClientes As Boolean, ByVal pActualizarTarifas As Boolean, ByVal pModoTarifas As Integer, ByVal pTarifas As Decimal(), ByRef Excepcion As String) As Boolean
         Dim pIVA As Decimal
-        Dim Din As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.Importe)
+        Dim Din As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
         Dim QLTp As New CapaUtil.zTableAdapter
 
         Dim TPrecios_Temporales As New CapaDatos.DsPreciosTemporales.Precios_TemporalesDataTable

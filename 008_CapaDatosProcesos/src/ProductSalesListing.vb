@@ -75,7 +75,7 @@ Partial Public Class SalesReports3
                 Dim sTs As String
                 ' This works like option L, except that the terminal condition comes from the
                 ' group builder.
-                sTs = GroupFilterBuilder.CondicionTerminalesGrupo(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                sTs = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
                 ' An empty group result gets the same Terminal = 0 substitute.
                 If sTs.Trim = "()" Then sTs = " (Terminal = 0) "
@@ -283,13 +283,13 @@ Partial Public Class SalesReports3
                 VarProducto_Servicio = DrGeneral.NumericoInt1
                 If _Mostrar_Ingredientes = 1 Then
                     ' Mode 1 prints the PLU as a whole number and mode 2 prints the description.
-                    Cadena = sDecimal(DrGeneral.Numerico1, zFormatStr.TipoDecimales.Cero, 0, True, False, RaLin, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = sDecimal(DrGeneral.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, RaLin, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 If _Mostrar_Ingredientes = 2 Then
                     Cadena = sString(DrGeneral.Cadena1, RaLin, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                Cadena2 = sDecimal(DrGeneral.Numerico2, zFormatStr.TipoDecimales._3, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                Cadena3 = sDecimal(DrGeneral.Numerico3, zFormatStr.TipoDecimales._6, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = sDecimal(DrGeneral.Numerico2, zFormatStr.TipoDecimales.Basico, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Cadena3 = sDecimal(DrGeneral.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                 ImpresionGeneral.EscribirTexto(Cadena & " " & Cadena2 & " " & Cadena3)
                 ' The totals span both kinds and add the unrounded values.
                 TotalUds += DrGeneral.Numerico2
@@ -297,10 +297,10 @@ Partial Public Class SalesReports3
             Next
             ImpresionGeneral.EscribirTexto(VarTrabajo.Ralla)
             Cadena = sString(Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = sDecimal(TotalUds, zFormatStr.TipoDecimales._3, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = sDecimal(TotalUds, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             ImpresionGeneral.EscribirTexto(Cadena & " " & Cadena2)
             Cadena = sString(Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-            Cadena2 = sDecimal(TotalBase, zFormatStr.TipoDecimales._6, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            Cadena2 = sDecimal(TotalBase, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             ImpresionGeneral.EscribirTexto(Cadena & " " & Cadena2)
 
             ImpresionGeneral.EscribirTexto(VarTrabajo.Ralla)

@@ -808,7 +808,7 @@ Partial Public Class ProfileArticleService
             ' The department description is looked up only for a nonzero code. Code 0 yields an
             ' empty description. The lookup runs once per returned row.
             If (art.Depto_Asoc_Combinado <> 0) Then
-                combAssocDepartmentDescription = DepartmentLookup.uQuery_Departamento(art.Depto_Asoc_Combinado, False)
+                combAssocDepartmentDescription = DepartmentLookup.ObtenerDescripcion(art.Depto_Asoc_Combinado, False)
             End If
 
             Dim combAssocMaxipantallaDesc As String = ""

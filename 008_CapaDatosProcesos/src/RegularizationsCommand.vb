@@ -51,7 +51,7 @@ Public Class RegularizationsCommand
         ' No matching row means the warehouse is unknown, and error 201600 carries the code that
         ' was sent.
         If dsAlmacenes.Rows.Count <= 0 Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201600, String.Format(Traducs.Traducs.Traduc(3649), codAlm))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201600, String.Format(Traducs.Traducs.Traduc(3649), codAlm))
             Exit Sub
         End If
 
@@ -67,7 +67,7 @@ Public Class RegularizationsCommand
         ta_mt.Fill(dsMotivosTraspaso, sCampos_Mot, sTabla_Mot, sWhere_Mot, "", False, True, "")
 
         If dsMotivosTraspaso.Rows.Count <= 0 Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201601, String.Format(Traducs.Traducs.Traduc(16262), codReg))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201601, String.Format(Traducs.Traducs.Traduc(16262), codReg))
             Exit Sub
         End If
 
@@ -83,7 +83,7 @@ Public Class RegularizationsCommand
         ta_art.Fill(dsArticulo, sCampos_Art, sTabla_Art, sWhere_Art, "", True, True, "")
 
         If dsArticulo.Rows.Count <= 0 Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201602, String.Format(Traducs.Traducs.Traduc(16263), id_art))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201602, String.Format(Traducs.Traducs.Traduc(16263), id_art))
             Exit Sub
         End If
         ' Only the first returned row is read, and the item's flags and description come from it.
@@ -127,9 +127,9 @@ Public Class RegularizationsCommand
         ' One failing slot adds all three errors, 201604 to 201606, each formatted with its own
         ' label.
         If error_1 Or error_2 Or error_3 Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201604, String.Format(Traducs.Traducs.Traduc(20628), sD1))
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201605, String.Format(Traducs.Traducs.Traduc(20629), sD2))
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201606, String.Format(Traducs.Traducs.Traduc(20630), sD3))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201604, String.Format(Traducs.Traducs.Traduc(20628), sD1))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201605, String.Format(Traducs.Traducs.Traduc(20629), sD2))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201606, String.Format(Traducs.Traducs.Traduc(20630), sD3))
             Exit Sub
         End If
 
@@ -162,7 +162,7 @@ Public Class RegularizationsCommand
                     ' SaveRegularization receives the definition's IdLinea, not the label text.
                     id_definicionTyC_1 = CType(dsArticulos_TyC_Definicion.Rows.Item(0), CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow).IdLinea
                 Else
-                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201607, String.Format(Traducs.Traducs.Traduc(20631), sD1, id_art, row_art.Descripcion))
+                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201607, String.Format(Traducs.Traducs.Traduc(20631), sD1, id_art, row_art.Descripcion))
                     Exit Sub
                 End If
             Else
@@ -179,7 +179,7 @@ Public Class RegularizationsCommand
                 If dsArticulos_TyC_Definicion.Rows.Count > 0 Then
                     id_definicionTyC_2 = CType(dsArticulos_TyC_Definicion.Rows.Item(0), CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow).IdLinea
                 Else
-                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201608, String.Format(Traducs.Traducs.Traduc(20632), sD2, id_art, row_art.Descripcion))
+                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201608, String.Format(Traducs.Traducs.Traduc(20632), sD2, id_art, row_art.Descripcion))
                     Exit Sub
                 End If
             Else
@@ -196,7 +196,7 @@ Public Class RegularizationsCommand
                 If dsArticulos_TyC_Definicion.Rows.Count > 0 Then
                     id_definicionTyC_3 = CType(dsArticulos_TyC_Definicion.Rows.Item(0), CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow).IdLinea
                 Else
-                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201609, String.Format(Traducs.Traducs.Traduc(20633), sD3, id_art, row_art.Descripcion))
+                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201609, String.Format(Traducs.Traducs.Traduc(20633), sD3, id_art, row_art.Descripcion))
                     Exit Sub
                 End If
             Else
@@ -206,7 +206,7 @@ Public Class RegularizationsCommand
             ' Every active slot either set an id or exited above, so this fires only when the
             ' matching rows carry IdLinea 0.
             If id_definicionTyC_1 = 0 And id_definicionTyC_2 = 0 And id_definicionTyC_3 = 0 Then
-                ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201610, String.Format(Traducs.Traducs.Traduc(20634), id_art, row_art.Descripcion))
+                ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201610, String.Format(Traducs.Traducs.Traduc(20634), id_art, row_art.Descripcion))
                 Exit Sub
             End If
 
@@ -215,14 +215,14 @@ Public Class RegularizationsCommand
 
         'if the Reg_Date field is not a date contained within the range between the minimum and maximum SQL server date, send an error message.
         If pInputParam.DateReg < CapaUtil.zSQL.FechaMinima OrElse pInputParam.DateReg > CapaUtil.zSQL.FechaMaxima Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201611, Traducs.Traducs.Traduc(16264))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201611, Traducs.Traducs.Traduc(16264))
             Exit Sub
         End If
 
         ' An empty string means success. Any other text is reported unchanged under 201612.
         Dim sError As String = LineItemValidator.SaveRegularization(pInputParam, id_definicionTyC_1, id_definicionTyC_2, id_definicionTyC_3, _there_is_definitions_and_it_is_a_TyC_art)
         If sError <> "" Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201612, sError)
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.Hosteleria_201612, sError)
             Exit Sub
         End If
 

@@ -148,10 +148,10 @@ Partial Class ReportParametersForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Estilo2
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Normal
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Recta
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(5, 5)
         Me.Calculator.MargenDer = 3
@@ -318,7 +318,7 @@ Partial Class ReportParametersForm
         Me.DocumentSixButton.BackColor = System.Drawing.Color.Transparent
         Me.DocumentSixButton.ConHover = True
         Me.DocumentSixButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DocumentSixButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.DocumentSixButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.DocumentSixButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DocumentSixButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.DocumentSixButton.Image = Nothing
@@ -330,7 +330,7 @@ Partial Class ReportParametersForm
         Me.DocumentSixButton.Tag = "6"
         Me.DocumentSixButton.Text = "Fra. Rectificativas"
         Me.DocumentSixButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DocumentSixButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.DocumentSixButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DocumentFiveButton
         '
@@ -338,7 +338,7 @@ Partial Class ReportParametersForm
         Me.DocumentFiveButton.BackColor = System.Drawing.Color.Transparent
         Me.DocumentFiveButton.ConHover = True
         Me.DocumentFiveButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DocumentFiveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.DocumentFiveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.DocumentFiveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DocumentFiveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.DocumentFiveButton.Image = Nothing
@@ -350,7 +350,7 @@ Partial Class ReportParametersForm
         Me.DocumentFiveButton.Tag = "5"
         Me.DocumentFiveButton.Text = "Todos"
         Me.DocumentFiveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DocumentFiveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.DocumentFiveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DocumentFourButton
         '
@@ -358,7 +358,7 @@ Partial Class ReportParametersForm
         Me.DocumentFourButton.BackColor = System.Drawing.Color.Transparent
         Me.DocumentFourButton.ConHover = True
         Me.DocumentFourButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DocumentFourButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.DocumentFourButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.DocumentFourButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DocumentFourButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.DocumentFourButton.Image = Nothing
@@ -370,7 +370,7 @@ Partial Class ReportParametersForm
         Me.DocumentFourButton.Tag = "4"
         Me.DocumentFourButton.Text = "Albaranes"
         Me.DocumentFourButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DocumentFourButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.DocumentFourButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DocumentTwoButton
         '
@@ -378,7 +378,7 @@ Partial Class ReportParametersForm
         Me.DocumentTwoButton.BackColor = System.Drawing.Color.Transparent
         Me.DocumentTwoButton.ConHover = True
         Me.DocumentTwoButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DocumentTwoButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.DocumentTwoButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.DocumentTwoButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DocumentTwoButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.DocumentTwoButton.Image = Nothing
@@ -390,7 +390,7 @@ Partial Class ReportParametersForm
         Me.DocumentTwoButton.Tag = "2"
         Me.DocumentTwoButton.Text = "Tickets Mesas"
         Me.DocumentTwoButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DocumentTwoButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.DocumentTwoButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DocumentOneButton
         '
@@ -398,7 +398,7 @@ Partial Class ReportParametersForm
         Me.DocumentOneButton.BackColor = System.Drawing.Color.Transparent
         Me.DocumentOneButton.ConHover = True
         Me.DocumentOneButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DocumentOneButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.DocumentOneButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.DocumentOneButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DocumentOneButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.DocumentOneButton.Image = Nothing
@@ -410,7 +410,7 @@ Partial Class ReportParametersForm
         Me.DocumentOneButton.Tag = "1"
         Me.DocumentOneButton.Text = "Tickets Barra"
         Me.DocumentOneButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DocumentOneButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.DocumentOneButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'RepPanel
         '
@@ -520,7 +520,7 @@ Partial Class ReportParametersForm
         Me.CancelationFourButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelationFourButton.ConHover = True
         Me.CancelationFourButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelationFourButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.CancelationFourButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.CancelationFourButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelationFourButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelationFourButton.Image = Nothing
@@ -532,7 +532,7 @@ Partial Class ReportParametersForm
         Me.CancelationFourButton.Tag = "4"
         Me.CancelationFourButton.Text = "Todos"
         Me.CancelationFourButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelationFourButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.CancelationFourButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelationTwoButton
         '
@@ -540,7 +540,7 @@ Partial Class ReportParametersForm
         Me.CancelationTwoButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelationTwoButton.ConHover = True
         Me.CancelationTwoButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelationTwoButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.CancelationTwoButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.CancelationTwoButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelationTwoButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelationTwoButton.Image = Nothing
@@ -552,7 +552,7 @@ Partial Class ReportParametersForm
         Me.CancelationTwoButton.Tag = "2"
         Me.CancelationTwoButton.Text = "Solo las NO Enviadas a Cocina"
         Me.CancelationTwoButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelationTwoButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.CancelationTwoButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelationThreeButton
         '
@@ -560,7 +560,7 @@ Partial Class ReportParametersForm
         Me.CancelationThreeButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelationThreeButton.ConHover = True
         Me.CancelationThreeButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelationThreeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.CancelationThreeButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.CancelationThreeButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelationThreeButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelationThreeButton.Image = Nothing
@@ -572,7 +572,7 @@ Partial Class ReportParametersForm
         Me.CancelationThreeButton.Tag = "3"
         Me.CancelationThreeButton.Text = "Solo con Emisión de Comprobante"
         Me.CancelationThreeButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelationThreeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.CancelationThreeButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelationOneButton
         '
@@ -580,7 +580,7 @@ Partial Class ReportParametersForm
         Me.CancelationOneButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelationOneButton.ConHover = True
         Me.CancelationOneButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelationOneButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Relieve
+        Me.CancelationOneButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConEfectoDeProfundidad
         Me.CancelationOneButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelationOneButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelationOneButton.Image = Nothing
@@ -592,7 +592,7 @@ Partial Class ReportParametersForm
         Me.CancelationOneButton.Tag = "1"
         Me.CancelationOneButton.Text = "Solo las Enviadas a Cocina"
         Me.CancelationOneButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelationOneButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNormal
+        Me.CancelationOneButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'WaiterPanel
         '
@@ -999,7 +999,7 @@ Partial Class ReportParametersForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinBoton
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(244, 14)
         Me.HelpButton.Name = "btn_ayuda"
@@ -1008,7 +1008,7 @@ Partial Class ReportParametersForm
         Me.HelpButton.TabIndex = 8
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AyudaNaranja
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         Me.HelpButton.Visible = False
         '
         'SeriesPanel

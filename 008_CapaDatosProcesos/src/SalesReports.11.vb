@@ -145,8 +145,8 @@ Partial Class SalesReports
             ' below.
             TerminalInicial = TerminalMaintenanceValidator.GetTerminalDescription(ParametroDec("TerminalInicial"))
             TerminalFinal = TerminalMaintenanceValidator.GetTerminalDescription(ParametroDec("TerminalFinal"))
-            DeparInicialT = DepartmentLookup.GetDepartmentDescription(ParametroDec("DeparIni"), True)
-            DeparFinalT = DepartmentLookup.GetDepartmentDescription(ParametroDec("DeparFin"), True)
+            DeparInicialT = DepartmentLookup.ObtenerDescripcion(ParametroDec("DeparIni"), True)
+            DeparFinalT = DepartmentLookup.ObtenerDescripcion(ParametroDec("DeparFin"), True)
 
             AsignarParametro("DescTermIni", TerminalInicial, True)
             AsignarParametro("DescTermFin", TerminalFinal, True)

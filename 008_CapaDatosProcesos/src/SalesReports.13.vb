@@ -61,7 +61,7 @@ Partial Public Class SalesReports
                         ReDim Preserve NomDepartamentos(cs0)
                     End If
                     Departamentos(cs0) = cr0
-                    NomDepartamentos(cs0) = DepartmentLookup.aied(cr0, True)
+                    NomDepartamentos(cs0) = DepartmentLookup.ObtenerDescripcion(cr0, True)
                 End If
             Next
 
@@ -143,7 +143,7 @@ Partial Public Class SalesReports
 
             Ta.Fill(TablaLineas, cCampos, cEstructura, cFiltro, "Articulo", False, True, "")
 
-            Dim cls As New CapaUtil.zClsDinero(zDecimales.TipoRedondeo.Discreto)
+            Dim cls As New CapaUtil.zClsDinero(zDecimales.TipoRedondeo.VentasParaTotal)
 
             ' The department list is rebuilt because invoices use the article's sales department,
             ' which may cover a different set than the tickets.
@@ -164,7 +164,7 @@ Partial Public Class SalesReports
                         ReDim Preserve NomDepartamentos(cs0)
                     End If
                     Departamentos(cs0) = cr0
-                    NomDepartamentos(cs0) = DepartmentLookup.aied(cr0, True)
+                    NomDepartamentos(cs0) = DepartmentLookup.ObtenerDescripcion(cr0, True)
 
                 End If
             Next

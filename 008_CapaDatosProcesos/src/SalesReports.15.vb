@@ -491,7 +491,7 @@ Public Class SalesReports
             End If
 
 
-            Dim lTotal As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.Euro2)
+            Dim lTotal As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
 
             ' When the ticket total differs from what was collected, the per-document base and VAT
             ' sums are discarded. The split is recomputed from amounts at rate 21: collected from
@@ -506,13 +506,13 @@ Public Class SalesReports
                 BaseActualFP = TotalTotal - TotalCobrado
                 ' A fresh instance is made for each split so values from the previous Asignar are
                 ' not carried over.
-                lTotal = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.Euro2)
+                lTotal = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
                 lTotal.Asignar(BaseActualFP, 21, True, 0)
                 TotalBaseDoc = lTotal.ValorBase
                 TotalIvaDoc = lTotal.ValorIva
             End If
 
-            lTotal = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.Euro2)
+            lTotal = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
 
             ' This is the same recomputation for invoices, using the invoice total against the
             ' paid due entries.
@@ -521,7 +521,7 @@ Public Class SalesReports
                 TotalBaseFactCob = lTotal.ValorBase
                 TotalIvaFactCob = lTotal.ValorIva
                 BaseActualFP = TotalTotalGes - TotalCobradoGes
-                lTotal = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.Euro2)
+                lTotal = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
                 lTotal.Asignar(BaseActualFP, 21, True, 0)
                 TotalBaseFact = lTotal.ValorBase
                 TotalIvaFact = lTotal.ValorIva

@@ -200,7 +200,7 @@ Public Class SalesReports
         unidades = 0
         total = 0
       Next
-      Dim lineaDiferenciaAcumulando As New zClsDinero(zDecimales.TipoRedondeo.Contable)
+      Dim lineaDiferenciaAcumulando As New zClsDinero(zDecimales.TipoRedondeo.VentasParaTotal)
       Dim BaseRestada As Decimal
 
       For Each lin_q_hay_que_tocar As DeparPlusRow In DsInf

@@ -104,7 +104,7 @@ Public Class SalesReports
                             ReDim Preserve TDep_Desc(TCantDep)
                         End If
                         TDep(TCantDep) = TLastDep
-                        TDep_Desc(TCantDep) = DepartmentLookup.aied(TLastDep, True)
+                        TDep_Desc(TCantDep) = DepartmentLookup.ObtenerDescripcion(TLastDep, True)
                     End If
                 Next
                 TLastDep = -1
@@ -132,7 +132,7 @@ Public Class SalesReports
                                 ReDim Preserve TDep_Desc(TCantDep)
                             End If
                             TDep(TCantDep) = TLastDep
-                            TDep_Desc(TCantDep) = DepartmentLookup.aied(TLastDep, True)
+                            TDep_Desc(TCantDep) = DepartmentLookup.ObtenerDescripcion(TLastDep, True)
                         End If
                     End If
                 Next
@@ -161,7 +161,7 @@ Public Class SalesReports
                                 ReDim Preserve TDep_Desc(TCantDep)
                             End If
                             TDep(TCantDep) = TLastDep
-                            TDep_Desc(TCantDep) = DepartmentLookup.aied(TLastDep, True)
+                            TDep_Desc(TCantDep) = DepartmentLookup.ObtenerDescripcion(TLastDep, True)
                         End If
                     End If
                 Next

@@ -85,7 +85,7 @@ Public Class SalesReports
 
             ' One instance is reassigned for every delivery note line that needs its base
             ' recalculated, using commercial rounding.
-            rwDo = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.NumerosComerciales)
+            rwDo = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
             For Each rwAlb In dtAlb.Select("", "Articulo")
                 If rwAlb.Articulo <> bfArt Then
                     bfArt = rwAlb.Articulo

@@ -108,7 +108,7 @@ Partial Public Class SalesReports
                   aNombre(intContador) = ""
                End If
                ' The department name is looked up once per article, not once per row.
-               aDescDepartamento(intContador) = DepartmentLookup.aied(aDepartamento(intContador), True)
+               aDescDepartamento(intContador) = DepartmentLookup.ObtenerDescripcion(aDepartamento(intContador), True)
             End If
          Next
 
@@ -208,7 +208,7 @@ Partial Public Class SalesReports
                   aNombre(intContador) = ""
                End If
                aDepartamento(intContador) = DrTpv.Cod_Depto_Venta
-               aDescDepartamento(intContador) = DepartmentLookup.aied(aDepartamento(intContador), True)
+               aDescDepartamento(intContador) = DepartmentLookup.ObtenerDescripcion(aDepartamento(intContador), True)
             End If
          Next
 
@@ -313,7 +313,7 @@ Partial Public Class SalesReports
                   ' from Articulos.Descripcion.
                   aNombre(intContador) = DrTpv.Descripcion_Auxiliar
                   aDepartamento(intContador) = DrTpv.Cod_Depto_Venta
-                  aDescDepartamento(intContador) = DepartmentLookup.aied(aDepartamento(intContador), True)
+                  aDescDepartamento(intContador) = DepartmentLookup.ObtenerDescripcion(aDepartamento(intContador), True)
                End If
             End If
          Next
@@ -389,7 +389,7 @@ Partial Public Class SalesReports
                aArticulo(intContador) = decArticulo
                aNombre(intContador) = DrMenus.Descripcion
                aDepartamento(intContador) = DrMenus.Cod_Depto_Venta
-               aDescDepartamento(intContador) = DepartmentLookup.aied(aDepartamento(intContador), True)
+               aDescDepartamento(intContador) = DepartmentLookup.ObtenerDescripcion(aDepartamento(intContador), True)
             End If
          Next
 
@@ -469,7 +469,7 @@ Partial Public Class SalesReports
                aArticulo(intContador) = decArticulo
                aNombre(intContador) = DrMenus.Descripcion
                aDepartamento(intContador) = DrMenus.Cod_Depto_Venta
-               aDescDepartamento(intContador) = DepartmentLookup.aied(aDepartamento(intContador), True)
+               aDescDepartamento(intContador) = DepartmentLookup.ObtenerDescripcion(aDepartamento(intContador), True)
             End If
          Next
 
@@ -547,7 +547,7 @@ Partial Public Class SalesReports
                aArticulo(intContador) = decArticulo
                aNombre(intContador) = DrMenus.Descripcion
                aDepartamento(intContador) = DrMenus.Cod_Depto_Venta
-               aDescDepartamento(intContador) = DepartmentLookup.aied(aDepartamento(intContador), True)
+               aDescDepartamento(intContador) = DepartmentLookup.ObtenerDescripcion(aDepartamento(intContador), True)
             End If
          Next
 

@@ -164,7 +164,7 @@ Partial Class SalesReports
          sqlOrden = "Terminal, PLU"
          lsSQLWhereTipo = " AND " & " (Departamento = " & ParametroSQL("Departamento") & ")"
          sqlCondi = lsSQLWhere & lsSQLWhereTipo
-         lsNomDepart = DepartmentLookup.aied(ParametroDec("Departamento"), True)
+         lsNomDepart = DepartmentLookup.ObtenerDescripcion(ParametroDec("Departamento"), True)
          ' ndxCodFamil is reused to hold the previous PLU, so it is reset. A stale family code
          ' could otherwise match the first PLU.
          ndxCodFamil = -1D

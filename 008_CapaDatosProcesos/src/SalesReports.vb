@@ -202,7 +202,7 @@ Partial Public Class SalesReports
                             ReDim Preserve nombresDepar(pubcounta)
                         End If
                         departamentos(pubcounta) = pubcol
-                        nombresDepar(pubcounta) = DepartmentLookup.aied(pubcol, True)
+                        nombresDepar(pubcounta) = DepartmentLookup.ObtenerDescripcion(pubcol, True)
                     End If
                 Next
 
@@ -233,7 +233,7 @@ Partial Public Class SalesReports
                                 ReDim Preserve nombresDepar(pubcounta)
                             End If
                             departamentos(pubcounta) = pubcol
-                            nombresDepar(pubcounta) = DepartmentLookup.aied(pubcol, True)
+                            nombresDepar(pubcounta) = DepartmentLookup.ObtenerDescripcion(pubcol, True)
                         End If
                     End If
                 Next

@@ -196,7 +196,7 @@ Public Class SalesReports2
             ImporteV = 0
             Importe = 0
 
-            deci = New zClsDinero(zDecimales.TipoRedondeo.Contable)
+            deci = New zClsDinero(zDecimales.TipoRedondeo.VentasParaTotal)
             pre = -1
 
             For Rep = 0 To I
@@ -391,7 +391,7 @@ Public Class SalesReports2
             ImporteT = 0
             Iva = 0
 
-            deci = New zClsDinero(zDecimales.TipoRedondeo.Contable)
+            deci = New zClsDinero(zDecimales.TipoRedondeo.VentasParaTotal)
             pre = -1
 
             For Rep = 0 To I

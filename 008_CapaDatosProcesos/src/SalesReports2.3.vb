@@ -127,7 +127,7 @@ Partial Public Class SalesReports2
             Base1 = 0
             Base2 = 0
 
-            obDinero = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.Euro)
+            obDinero = New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.VentasParaTotal)
 
             Base11 = 0
             Base22 = 0

@@ -129,7 +129,7 @@ Partial Public Class SalesReports2
             Numeros = 0
             ' One instance serves every row, and Asignar is called again before each read of
             ' ValorIva and ValorRE.
-            ZDinero = New zClsDinero(zDecimales.TipoRedondeo.SinRedondeo)
+            ZDinero = New zClsDinero(zDecimales.TipoRedondeo.CalculoPreciso)
             Periodo1Total = 0
             Periodo2Total = 0
             Periodo1Unidades = 0

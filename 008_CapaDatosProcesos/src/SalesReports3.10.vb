@@ -103,7 +103,7 @@ Partial Public Class SalesReports3
                 ' break below.
                 If TerminalAnt = 0 Then
                     obje.EscribirTexto(Vt.Ralla)
-                    Cadena = CapaUtil.zFormatStr.sDecimal(dw2.Terminal, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = CapaUtil.zFormatStr.sDecimal(dw2.Terminal, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.akeb(dw2.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
@@ -117,14 +117,14 @@ Partial Public Class SalesReports3
                     Total = Total + ImporteLinea
                     obje.EscribirTexto(Vt.Ralla)
                     Cadena = CapaUtil.zFormatStr.sString(Traduc(6218), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    cadena1 = CapaUtil.zFormatStr.sDecimal(ImporteLinea, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    cadena1 = CapaUtil.zFormatStr.sDecimal(ImporteLinea, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
                     ImporteLinea = 0
                     obje.EscribirTexto(" ")
                     obje.EscribirTexto(" ")
                     obje.EscribirTexto(Vt.Ralla)
-                    Cadena = CapaUtil.zFormatStr.sDecimal(dw2.Terminal, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = CapaUtil.zFormatStr.sDecimal(dw2.Terminal, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.akeb(dw2.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
@@ -133,9 +133,9 @@ Partial Public Class SalesReports3
                 End If
 
                 Cadena = CapaUtil.zFormatStr.sString(dw2.Cadena1, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                cadena1 = CapaUtil.zFormatStr.sDecimal(dw2.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                cadena2 = CapaUtil.zFormatStr.sDecimal(dw2.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                cadena3 = CapaUtil.zFormatStr.sDecimal(dw2.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                cadena1 = CapaUtil.zFormatStr.sDecimal(dw2.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                cadena2 = CapaUtil.zFormatStr.sDecimal(dw2.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                cadena3 = CapaUtil.zFormatStr.sDecimal(dw2.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 obje.EscribirTexto(Cadena & " " & cadena1 & " " & cadena2 & " " & cadena3)
 
                 ' Only Numerico1 is summed into the subtotal. For example, rows with Numerico1 of
@@ -152,7 +152,7 @@ Partial Public Class SalesReports3
                 Total = Total + ImporteLinea
                 obje.EscribirTexto(Vt.Ralla)
                 Cadena = CapaUtil.zFormatStr.sString(Traduc(6218), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                cadena1 = CapaUtil.zFormatStr.sDecimal(ImporteLinea, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                cadena1 = CapaUtil.zFormatStr.sDecimal(ImporteLinea, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 obje.EscribirTexto(Cadena & " " & cadena1)
                 obje.EscribirTexto(Vt.Ralla)
             End If
@@ -172,7 +172,7 @@ Partial Public Class SalesReports3
 
                 If TerminalAnt = 0 Then
                     obje.EscribirTexto(Vt.Ralla)
-                    Cadena = CapaUtil.zFormatStr.sDecimal(dw4.Terminal, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = CapaUtil.zFormatStr.sDecimal(dw4.Terminal, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.akeb(dw4.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
@@ -184,14 +184,14 @@ Partial Public Class SalesReports3
                     Total = Total + ImporteLinea
                     obje.EscribirTexto(Vt.Ralla)
                     Cadena = CapaUtil.zFormatStr.sString(Traduc(6218), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    cadena1 = CapaUtil.zFormatStr.sDecimal(ImporteLinea, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    cadena1 = CapaUtil.zFormatStr.sDecimal(ImporteLinea, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
                     ImporteLinea = 0
                     obje.EscribirTexto(" ")
                     obje.EscribirTexto(" ")
                     obje.EscribirTexto(Vt.Ralla)
-                    Cadena = CapaUtil.zFormatStr.sDecimal(dw4.Terminal, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = CapaUtil.zFormatStr.sDecimal(dw4.Terminal, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.akeb(dw4.Terminal), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     obje.EscribirTexto(Cadena & " " & cadena1)
                     obje.EscribirTexto(Vt.Ralla)
@@ -200,8 +200,8 @@ Partial Public Class SalesReports3
 
                 End If
 
-                Cadena = CapaUtil.zFormatStr.sFecha(dw4.Fecha, CapaUtil.zFormatStr.TipoFecha.FechaCorta)
-                cadena1 = CapaUtil.zFormatStr.sDecimal(dw4.Importe_Entrada, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena = CapaUtil.zFormatStr.sFecha(dw4.Fecha, CapaUtil.zFormatStr.TipoFecha.SoloFecha)
+                cadena1 = CapaUtil.zFormatStr.sDecimal(dw4.Importe_Entrada, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 obje.EscribirTexto(Cadena & " " & cadena1)
                 ImporteLinea = ImporteLinea + dw4.Importe_Entrada
 
@@ -215,7 +215,7 @@ Partial Public Class SalesReports3
                 Total = Total + ImporteLinea
                 obje.EscribirTexto(Vt.Ralla)
                 Cadena = CapaUtil.zFormatStr.sString(Traduc(6218), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                cadena1 = CapaUtil.zFormatStr.sDecimal(ImporteLinea, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                cadena1 = CapaUtil.zFormatStr.sDecimal(ImporteLinea, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 obje.EscribirTexto(Cadena & " " & cadena1)
                 obje.EscribirTexto(Vt.Ralla)
                 ImporteLinea = 0
@@ -227,7 +227,7 @@ Partial Public Class SalesReports3
             ' The grand total includes both sections, e.g. tips 3.50 plus manual tips 2.00 prints
             ' 5.50.
             Cadena = CapaUtil.zFormatStr.sString("TOTAL GENERAL ", 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            cadena1 = CapaUtil.zFormatStr.sDecimal(Total, CapaUtil.zFormatStr.TipoDecimales.Dos, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            cadena1 = CapaUtil.zFormatStr.sDecimal(Total, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             obje.EscribirTexto(Cadena & " " & cadena1)
             obje.EscribirTexto(Vt.Ralla)
 
@@ -287,7 +287,7 @@ Partial Public Class SalesReports3
 
             If CStr(ParametroSQL("OpcionListar")) = "'G'" Then
 
-                Dim Cadena1 As String = GroupFilterBuilder.agzf(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
+                Dim Cadena1 As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
 
                 ' The same empty-list fallback applies to the group list.
                 If Cadena1.Trim = "()" Then Cadena1 = " (Terminal = 0) "

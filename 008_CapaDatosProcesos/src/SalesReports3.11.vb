@@ -103,7 +103,7 @@ Partial Public Class SalesReports3
                 ' here.
                 If CodTerminal = 0 Then
                     im.EscribirTexto(VT.Ralla)
-                    STexto = zFormatStr.sDecimal(Fila.NumericoInt1, TipoDecimales.Entero, 0, True, False, 6, 0)
+                    STexto = zFormatStr.sDecimal(Fila.NumericoInt1, TipoDecimales.Basico, 0, True, False, 6, 0)
                     STexto1 = zFormatStr.sString(Fila.Cadena2, 30, 0)
                     im.EscribirTexto(STexto & " " & STexto1)
                     im.EscribirTexto(VT.Ralla)
@@ -124,16 +124,16 @@ Partial Public Class SalesReports3
                 If CodTerminal <> 0 And CodTerminal <> Fila.NumericoInt1 Then
                     im.EscribirTexto(" ")
                     STexto = zFormatStr.sString(Traduc(6241), 20, 0)
-                    STexto1 = zFormatStr.sDecimal(TotalNum, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                    STexto1 = zFormatStr.sDecimal(TotalNum, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                     im.EscribirTexto(STexto & " " & STexto1)
                     STexto = zFormatStr.sString(Traduc(5899), 20, 0)
-                    STexto1 = zFormatStr.sDecimal(TotalImporte, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                    STexto1 = zFormatStr.sDecimal(TotalImporte, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                     im.EscribirTexto(STexto & " " & STexto1)
                     STexto = zFormatStr.sString(Traduc(6242), 20, 0)
-                    STexto1 = zFormatStr.sDecimal(TotalTAS, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                    STexto1 = zFormatStr.sDecimal(TotalTAS, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                     im.EscribirTexto(STexto & " " & STexto1)
                     STexto = zFormatStr.sString(Traduc(6243), 20, 0)
-                    STexto1 = zFormatStr.sDecimal(TotalImporteTR, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                    STexto1 = zFormatStr.sDecimal(TotalImporteTR, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                     im.EscribirTexto(STexto & " " & STexto1)
                     Dim MediaTA As Decimal
                     ' Decimal division by zero throws, so the average is 0 when the third total is
@@ -145,7 +145,7 @@ Partial Public Class SalesReports3
                     End If
 
                     STexto = zFormatStr.sString(Traduc(6245), 20, 0)
-                    STexto1 = zFormatStr.sDecimal(MediaTA, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                    STexto1 = zFormatStr.sDecimal(MediaTA, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                     im.EscribirTexto(STexto & " " & STexto1)
                     im.EscribirTexto(VT.Ralla)
 
@@ -163,7 +163,7 @@ Partial Public Class SalesReports3
 
                     ' The header for the new terminal is taken from the current row, which is the
                     ' first row of that terminal.
-                    STexto = zFormatStr.sDecimal(Fila.NumericoInt1, TipoDecimales.Entero, 0, True, False, 6, 0)
+                    STexto = zFormatStr.sDecimal(Fila.NumericoInt1, TipoDecimales.Basico, 0, True, False, 6, 0)
                     STexto1 = zFormatStr.sString(Fila.Cadena2, 30, 0)
                     im.EscribirTexto(STexto & " " & STexto1)
                     im.EscribirTexto(VT.Ralla)
@@ -180,10 +180,10 @@ Partial Public Class SalesReports3
 
 
                 STexto = zFormatStr.sInteger(Fila.NumericoInt2, True, 4, 0)
-                STexto1 = zFormatStr.sDecimal(Fila.NumericoInt3, TipoDecimales.Entero, 0, True, False, 5, TipoAlineado.Derecha)
-                STexto2 = zFormatStr.sDecimal(Fila.Numerico1, TipoDecimales.Decimal6, 2, True, False, 10, TipoAlineado.Derecha)
-                STextoImp = zFormatStr.sDecimal(Fila.Numerico2, TipoDecimales.Entero, 0, True, False, 6, TipoAlineado.Derecha)
-                STextoImpMedio = zFormatStr.sDecimal(Fila.Numerico3, TipoDecimales.Decimal6, 2, True, False, 6, TipoAlineado.Derecha)
+                STexto1 = zFormatStr.sDecimal(Fila.NumericoInt3, TipoDecimales.Basico, 0, True, False, 5, TipoAlineado.Derecha)
+                STexto2 = zFormatStr.sDecimal(Fila.Numerico1, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                STextoImp = zFormatStr.sDecimal(Fila.Numerico2, TipoDecimales.Basico, 0, True, False, 6, TipoAlineado.Derecha)
+                STextoImpMedio = zFormatStr.sDecimal(Fila.Numerico3, TipoDecimales.Basico, 2, True, False, 6, TipoAlineado.Derecha)
                 im.EscribirTexto(STexto & " " & STexto1 & " " & STexto2 & " " & STextoImp & " " & STextoImpMedio)
 
                 ' The row is added after any break has been printed, so it counts toward its own
@@ -202,16 +202,16 @@ Partial Public Class SalesReports3
             If CodTerminal > 0 Then
                 im.EscribirTexto(" ")
                 STexto = zFormatStr.sString(Traduc(6241), 20, 0)
-                STexto1 = zFormatStr.sDecimal(TotalNum, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                STexto1 = zFormatStr.sDecimal(TotalNum, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                 im.EscribirTexto(STexto & " " & STexto1)
                 STexto = zFormatStr.sString(Traduc(5899), 20, 0)
-                STexto1 = zFormatStr.sDecimal(TotalImporte, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                STexto1 = zFormatStr.sDecimal(TotalImporte, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                 im.EscribirTexto(STexto & " " & STexto1)
                 STexto = zFormatStr.sString(Traduc(6242), 20, 0)
-                STexto1 = zFormatStr.sDecimal(TotalTAS, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                STexto1 = zFormatStr.sDecimal(TotalTAS, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                 im.EscribirTexto(STexto & " " & STexto1)
                 STexto = zFormatStr.sString(Traduc(6243), 20, 0)
-                STexto1 = zFormatStr.sDecimal(TotalImporteTR, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                STexto1 = zFormatStr.sDecimal(TotalImporteTR, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                 im.EscribirTexto(STexto & " " & STexto1)
                 Dim MediaTA As Decimal
                 ' Same zero guard as in the per-terminal break, for the last terminal.
@@ -222,7 +222,7 @@ Partial Public Class SalesReports3
                 End If
 
                 STexto = zFormatStr.sString(Traduc(6245), 20, 0)
-                STexto1 = zFormatStr.sDecimal(MediaTA, TipoDecimales.Decimal6, 0, True, False, 10, TipoAlineado.Derecha)
+                STexto1 = zFormatStr.sDecimal(MediaTA, TipoDecimales.Basico, 0, True, False, 10, TipoAlineado.Derecha)
                 im.EscribirTexto(STexto & " " & STexto1)
                 im.EscribirTexto(VT.Ralla)
 

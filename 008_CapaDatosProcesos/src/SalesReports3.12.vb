@@ -51,7 +51,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim terminalFilter As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Menus.")
+                Dim terminalFilter As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Menus.")
 
                 If terminalFilter.Trim = "()" Then terminalFilter = " (Documentos_Menus.Terminal = 0) "
 
@@ -167,7 +167,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim terminalFilter As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim terminalFilter As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
                 If terminalFilter.Trim = "()" Then terminalFilter = " (Documentos_Lineas.Terminal = 0) "
 

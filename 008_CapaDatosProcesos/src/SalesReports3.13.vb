@@ -160,8 +160,8 @@ Partial Public Class SalesReports3
                                 Impresion.EscribirTexto(" ")
 
                                 sLinea = zFormatStr.sString("TOTAL TURNO .......  ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
-                                Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                                Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                                Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                                Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                                 Impresion.EscribirTexto("   " & sLinea & " " & Caracteres_Seis)
                                 sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                                 Impresion.EscribirTexto("   " & sLinea & "    " & Caracteres_Dos)
@@ -199,8 +199,8 @@ Partial Public Class SalesReports3
                             If TotalTurnos <> -1 Then
                                 Impresion.EscribirTexto(" ")
                                 sLinea = zFormatStr.sString("TOTAL TURNO .......  ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
-                                Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                                Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                                Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                                Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                                 Impresion.EscribirTexto("   " & sLinea & " " & Caracteres_Seis)
                                 sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                                 Impresion.EscribirTexto("   " & sLinea & "    " & Caracteres_Dos)
@@ -229,14 +229,14 @@ Partial Public Class SalesReports3
                         End If
                         Caracteres_Dos = ""
                         Caracteres_Tres = ""
-                        sLinea = zFormatStr.sDecimal(rTurno.FormaPago, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        sLinea = zFormatStr.sDecimal(rTurno.FormaPago, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         Concepto = rTurno.Concepto
                         ' Voucher payment types get a suffix. This can push the concept past the
                         ' column width, which the split below handles.
-                        If PaymentFormNames.TiposFP(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValesVentasEmitidos Then
+                        If PaymentFormNames.TiposFP(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValeEmitido Then
                             Concepto = Concepto & " Vales Emitidos"
                         End If
-                        If PaymentFormNames.TiposFP(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValesRecibidos Then
+                        If PaymentFormNames.TiposFP(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValeRecibido Then
                             Concepto = Concepto & " Vales Recibidos"
                         End If
 
@@ -256,11 +256,11 @@ Partial Public Class SalesReports3
                         ' the exit column, four characters further right, and leaves the other
                         ' column empty.
                         If rTurno.Entrada_Salida = 1 Then
-                            Caracteres_Dos = zFormatStr.sDecimal(rTurno.Importe_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                            Caracteres_Dos = zFormatStr.sDecimal(rTurno.Importe_Entrada, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                         Else
-                            Caracteres_Tres = zFormatStr.sDecimal(rTurno.Importe_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                            Caracteres_Tres = zFormatStr.sDecimal(rTurno.Importe_Salida, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                         End If
-                        Datos_Empleado = zFormatStr.sDecimal(rTurno.Empleado, zFormatStr.TipoDecimales.Ninguno, 0, False, False, 2, zFormatStr.TipoAlineado.Derecha)
+                        Datos_Empleado = zFormatStr.sDecimal(rTurno.Empleado, zFormatStr.TipoDecimales.Basico, 0, False, False, 2, zFormatStr.TipoAlineado.Derecha)
                         If Concep2 <> "" Then
                             Caracteres_Seis = zFormatStr.sString(Concep1, p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                             Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & " " & Caracteres_Dos & "    " & Caracteres_Tres & " " & Datos_Empleado)
@@ -286,8 +286,8 @@ Partial Public Class SalesReports3
                 If TotalTurnos <> -1 Then
                     Impresion.EscribirTexto(" ")
                     sLinea = zFormatStr.sString("TOTAL TURNO ....... ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
-                    Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                    Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                    Caracteres_Seis = zFormatStr.sDecimal(Importe_Entrada, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                    Caracteres_Dos = zFormatStr.sDecimal(Importe_Salida, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                     Impresion.EscribirTexto("   " & sLinea & " " & Caracteres_Seis)
                     sLinea = zFormatStr.sString(" ", p_Ancho_Cadena, zFormatStr.TipoAlineado.Izquierda)
                     Impresion.EscribirTexto("   " & sLinea & "    " & Caracteres_Dos)
@@ -312,15 +312,15 @@ Partial Public Class SalesReports3
                 Impresion.EscribirTexto(VarTrabajo.Ralla)
                 'mostramos los datos totales
                 sLinea = zFormatStr.sString(Traduc(6381), 20, zFormatStr.TipoAlineado.Izquierda)
-                Caracteres_Seis = zFormatStr.sDecimal(Total_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Caracteres_Seis = zFormatStr.sDecimal(Total_Entrada, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis)
                 sLinea = zFormatStr.sString(Traduc(6382), 20, zFormatStr.TipoAlineado.Izquierda)
-                Caracteres_Seis = zFormatStr.sDecimal(Total_Salida, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Caracteres_Seis = zFormatStr.sDecimal(Total_Salida, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis)
                 ' Net is entries minus exits. For example, 150.00 in and 40.00 out gives 110.00.
                 Dim TotalEnCajalinea1 As Decimal = Total_Entrada - Total_Salida
                 sLinea = zFormatStr.sString(Traduc(6383), 20, zFormatStr.TipoAlineado.Izquierda)
-                Caracteres_Seis = zFormatStr.sDecimal(TotalEnCajalinea1, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Caracteres_Seis = zFormatStr.sDecimal(TotalEnCajalinea1, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis)
                 Impresion.EscribirTexto(VarTrabajo.Ralla)
                 Impresion.EscribirTexto(zFormatStr.sString(Traduc(6385), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
@@ -333,9 +333,9 @@ Partial Public Class SalesReports3
                 ' (Cadena1) and its amount (Numerico2).
                 For Each Fp In FormasPagoArqueo
                     If Fp.Terminal = Arr_Terminal(Terminal) Then
-                        sLinea = zFormatStr.sDecimal(Fp.Numerico1, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        sLinea = zFormatStr.sDecimal(Fp.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         Caracteres_Seis = zFormatStr.sString(Fp.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
-                        Caracteres_Dos = zFormatStr.sDecimal(Fp.Numerico2, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Caracteres_Dos = zFormatStr.sDecimal(Fp.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & "  " & Caracteres_Dos)
                         Total_Entrada += Fp.Numerico2
                         'llenamos los array de datos
@@ -345,7 +345,7 @@ Partial Public Class SalesReports3
                     End If
                 Next
                 Impresion.EscribirTexto(" ")
-                sLinea = zFormatStr.sDecimal(Total_Entrada, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                sLinea = zFormatStr.sDecimal(Total_Entrada, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Impresion.EscribirTexto(Traduc(3777) & Space(17) & " " & sLinea)
                 Impresion.EscribirTexto(VarTrabajo.Ralla)
                 Impresion.EscribirTexto(" ")
@@ -366,16 +366,16 @@ Partial Public Class SalesReports3
                 ' assigned, so a method with an empty description is still listed.
                 For i = 1 To 99
                     If Not Descripcion_FormaPago(i) Is Nothing Then
-                        sLinea = zFormatStr.sDecimal(Total_EntradaFp(i), zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        sLinea = zFormatStr.sDecimal(Total_EntradaFp(i), zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         Caracteres_Seis = zFormatStr.sString(Descripcion_FormaPago(i), 20, zFormatStr.TipoAlineado.Izquierda)
-                        Caracteres_Dos = zFormatStr.sDecimal(Total_SalidaFp(i), zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Caracteres_Dos = zFormatStr.sDecimal(Total_SalidaFp(i), zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & "  " & Caracteres_Dos)
                         ' Acumulador starts at zero by default and is only added to here.
                         Acumulador += Total_SalidaFp(i)
                     End If
                 Next
                 Impresion.EscribirTexto(" ")
-                sLinea = zFormatStr.sDecimal(Acumulador, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                sLinea = zFormatStr.sDecimal(Acumulador, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Impresion.EscribirTexto(Traduc(3777) & Space(17) & " " & sLinea)
                 Impresion.EscribirTexto(VarTrabajo.Ralla)
                 Impresion.EscribirTexto(" ")
@@ -394,9 +394,9 @@ Partial Public Class SalesReports3
                 ' Bank deposits are listed in order of Numerico1 with the same three-column layout
                 ' as the payment-method lines.
                 For Each row In IngresosBancarios.Select("", "Numerico1")
-                    sLinea = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                    sLinea = zFormatStr.sDecimal(row.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                     Caracteres_Seis = zFormatStr.sString(row.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
-                    Caracteres_Dos = zFormatStr.sDecimal(row.Numerico2, zFormatStr.TipoDecimales.Standard, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    Caracteres_Dos = zFormatStr.sDecimal(row.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     Impresion.EscribirTexto(sLinea & " " & Caracteres_Seis & "  " & Caracteres_Dos)
                 Next
                 Impresion.EscribirTexto(VarTrabajo.Ralla)

@@ -44,7 +44,7 @@ Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim Wherexload As String = GroupFilterBuilder.BuildGroup(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim Wherexload As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If Wherexload.Trim = "()" Then Wherexload = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     Cwhere = "Tipo <> 4 AND" & Wherexload & "AND " &
@@ -130,7 +130,7 @@ Public Class SalesReports3
                         Linea = Linea + 1
                         If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.GetTerminalName(TermRup)
                         If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.GetLocalName(TermRup)
-                        If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.BuildGroup(TermRup)
+                        If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.DescripcionGrupo(TermRup)
                         ' Returns are folded into sales only when a line is first created, not
                         ' when merging. For example, sales of 500 over 10 tickets with returns of
                         ' 30 over 2 are written as 530 over 12, with returns 0.
@@ -220,7 +220,7 @@ Public Class SalesReports3
                     Linea = Linea + 1
                     If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.GetTerminalName(TermRup)
                     If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.GetLocalName(TermRup)
-                    If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.BuildGroup(TermRup)
+                    If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.DescripcionGrupo(TermRup)
                     If AppConfiguration.AddReturnsToSales() = True Then
                         ImpVenta += ImpDevol
                         ImpDevol = 0

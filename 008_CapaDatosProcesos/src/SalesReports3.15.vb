@@ -172,7 +172,7 @@ Partial Public Class SalesReports3
                     '   formateo de fecha cabecera  de 1 en 1 
                     '===========================================================
                     If Terminal.Fecha <> FechaHasta Then
-                        i = zFormatStr.sFecha(Terminal.Fecha, zFormatStr.TipoFecha.AAAAMMDD, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                        i = zFormatStr.sFecha(Terminal.Fecha, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
                         If Terminal.Fecha.DayOfWeek = DayOfWeek.Monday Then FechaCabeceraF_Dia_Semana = Traduc(466)
                         If Terminal.Fecha.DayOfWeek = DayOfWeek.Tuesday Then FechaCabeceraF_Dia_Semana = Traduc(467)
                         If Terminal.Fecha.DayOfWeek = DayOfWeek.Wednesday Then FechaCabeceraF_Dia_Semana = Traduc(6424)
@@ -190,9 +190,9 @@ Partial Public Class SalesReports3
                     Else
                         Media = 0
                     End If
-                    i = zFormatStr.sDecimal(Terminal.Numerico1, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    k = zFormatStr.sDecimal(Terminal.NumericoInt1, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    i = zFormatStr.sDecimal(Terminal.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    k = zFormatStr.sDecimal(Terminal.NumericoInt1, zFormatStr.TipoDecimales.Basico, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                     zImp.EscribirTexto(Traduc(6429) & i & " " & k & " " & l)
                     Tot_Base_Mesas = Tot_Base_Mesas + Terminal.Numerico1
                     Tot_Num_Mesas = Tot_Num_Mesas + Terminal.NumericoInt1
@@ -204,9 +204,9 @@ Partial Public Class SalesReports3
                     Else
                         Media = 0
                     End If
-                    i = zFormatStr.sDecimal(Terminal.Numerico2, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    k = zFormatStr.sDecimal(Terminal.NumericoInt2, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    i = zFormatStr.sDecimal(Terminal.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    k = zFormatStr.sDecimal(Terminal.NumericoInt2, zFormatStr.TipoDecimales.Basico, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                     ' The figures are the same either way. HayFSME only adds a note that table
                     ' invoices are included.
                     If HayFSME Then
@@ -227,9 +227,9 @@ Partial Public Class SalesReports3
                     Else
                         Media = 0
                     End If
-                    i = zFormatStr.sDecimal(Terminal.Numerico4, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    k = zFormatStr.sDecimal(Terminal.NumericoInt3, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    i = zFormatStr.sDecimal(Terminal.Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    k = zFormatStr.sDecimal(Terminal.NumericoInt3, zFormatStr.TipoDecimales.Basico, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                     zImp.EscribirTexto("FRA.RECT. " & i & " " & k & " " & l)
                     Tot_Base_Mesas = Tot_Base_Mesas + Terminal.Numerico4
                     Tot_Num_Mesas = Tot_Num_Mesas + Terminal.NumericoInt3
@@ -241,15 +241,15 @@ Partial Public Class SalesReports3
                     Else
                         Media = 0
                     End If
-                    i = zFormatStr.sDecimal(Terminal.Numerico3, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    k = zFormatStr.sDecimal(Terminal.NumericoInt4, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    i = zFormatStr.sDecimal(Terminal.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    k = zFormatStr.sDecimal(Terminal.NumericoInt4, zFormatStr.TipoDecimales.Basico, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                     zImp.EscribirTexto(Traduc(6435) & i & " " & k & " " & l)
                     Tot_Base_Mesas = Tot_Base_Mesas + Terminal.Numerico3
                     Tot_Num_Mesas = Tot_Num_Mesas + Terminal.NumericoInt4
                     '
-                    i = zFormatStr.sDecimal(Tot_Base_Mesas, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    k = zFormatStr.sDecimal(Tot_Num_Mesas, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    i = zFormatStr.sDecimal(Tot_Base_Mesas, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    k = zFormatStr.sDecimal(Tot_Num_Mesas, zFormatStr.TipoDecimales.Basico, -1, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                     zImp.EscribirTexto(Traduc(3777) & i & " " & k)
                     zImp.EscribirTexto(" ")
                 Else
@@ -257,7 +257,7 @@ Partial Public Class SalesReports3
                     '   formateo de fecha cabecera  de 1 en 1 
                     '===========================================================
                     If Terminal.Fecha <> FechaHasta Then
-                        i = zFormatStr.sFecha(Terminal.Fecha, zFormatStr.TipoFecha.AAAAMMDD, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                        i = zFormatStr.sFecha(Terminal.Fecha, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
                         If Terminal.Fecha.DayOfWeek = DayOfWeek.Monday Then FechaCabeceraF_Dia_Semana = Traduc(466)
                         If Terminal.Fecha.DayOfWeek = DayOfWeek.Tuesday Then FechaCabeceraF_Dia_Semana = Traduc(467)
                         If Terminal.Fecha.DayOfWeek = DayOfWeek.Wednesday Then FechaCabeceraF_Dia_Semana = Traduc(6424)
@@ -278,11 +278,11 @@ Partial Public Class SalesReports3
                     Else
                         Media = 0
                     End If
-                    i = zFormatStr.sDecimal(Terminal.Numerico1, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    i = zFormatStr.sDecimal(Terminal.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                     ' Summary mode uses narrower count (5) and average (8) fields. Date 10 +
                     ' weekday 7 + amount 9 + count 5 + average 8 + 4 spaces gives 43 columns.
-                    k = zFormatStr.sDecimal(Terminal.NumericoInt1, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 5, zFormatStr.TipoAlineado.Derecha)
-                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Euro, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                    k = zFormatStr.sDecimal(Terminal.NumericoInt1, zFormatStr.TipoDecimales.Basico, -1, True, False, 5, zFormatStr.TipoAlineado.Derecha)
+                    l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                     zImp.EscribirTexto(FechaF & " " & Dia_Semana_F & " " & i & " " & k & " " & l)
 
                     Tot_Base_Mesas = Tot_Base_Mesas + Terminal.Numerico1
@@ -315,10 +315,10 @@ Partial Public Class SalesReports3
                 ' Total lines use a 22-column label, a space and an 11-column value, 34 columns in
                 ' all.
                 i = zFormatStr.sString(Traduc(6448), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_Base_FV, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_Base_FV, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 i = zFormatStr.sString(Traduc(6449), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_NumHost_FV, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_NumHost_FV, zFormatStr.TipoDecimales.Basico, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 ' The grand averages use > 0 as the guard. For example, 1500.00 over 60 invoices
                 ' prints 25.00.
@@ -328,13 +328,13 @@ Partial Public Class SalesReports3
                     Media_Fac = 0
                 End If
                 i = zFormatStr.sString(Traduc(6451), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 i = zFormatStr.sString(Traduc(6452), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_Base_FSC_Mesas, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_Base_FSC_Mesas, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 i = zFormatStr.sString(Traduc(6453), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_NumHost_FSC_Mesas, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_NumHost_FSC_Mesas, zFormatStr.TipoDecimales.Basico, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 If V_Tot_NumHost_FSC_Mesas > 0 Then
                     Media_Fac = V_Tot_Base_FSC_Mesas / V_Tot_NumHost_FSC_Mesas
@@ -342,13 +342,13 @@ Partial Public Class SalesReports3
                     Media_Fac = 0
                 End If
                 i = zFormatStr.sString(Traduc(6454), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 i = zFormatStr.sString("TOTAL FACTURAS RECT. ", 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_Base_Fac_Rect, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_Base_Fac_Rect, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 i = zFormatStr.sString("TOTAL DOC. F. RECT.  ", 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_Num_Fac_Rect, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_Num_Fac_Rect, zFormatStr.TipoDecimales.Basico, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 If V_Tot_Num_Fac_Rect > 0 Then
                     Media_Fac = V_Tot_Base_Fac_Rect / V_Tot_Num_Fac_Rect
@@ -356,13 +356,13 @@ Partial Public Class SalesReports3
                     Media_Fac = 0
                 End If
                 i = zFormatStr.sString("TOTAL PROMED. RECT.  ", 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 i = zFormatStr.sString(Traduc(6463), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_Base_NCC_Rect, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_Base_NCC_Rect, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 i = zFormatStr.sString(Traduc(6465), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_Num_NCC_Rect, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_Num_NCC_Rect, zFormatStr.TipoDecimales.Basico, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 If V_Tot_Num_NCC_Rect > 0 Then
                     Media_Fac = V_Tot_Base_NCC_Rect / V_Tot_Num_NCC_Rect
@@ -370,15 +370,15 @@ Partial Public Class SalesReports3
                     Media_Fac = 0
                 End If
                 i = zFormatStr.sString(Traduc(6468), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
 
             Else
                 i = zFormatStr.sString(Traduc(6469), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_Base_FV, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_Base_FV, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 i = zFormatStr.sString(Traduc(6470), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(V_Tot_NumHost_FV, zFormatStr.TipoDecimales.SINDEC, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(V_Tot_NumHost_FV, zFormatStr.TipoDecimales.Basico, -1, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
                 If V_Tot_NumHost_FV > 0 Then
                     Media_Fac = V_Tot_Base_FV / V_Tot_NumHost_FV
@@ -386,7 +386,7 @@ Partial Public Class SalesReports3
                     Media_Fac = 0
                 End If
                 i = zFormatStr.sString(Traduc(6471), 22, zFormatStr.TipoAlineado.Izquierda)
-                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Euro, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                k = zFormatStr.sDecimal(Media_Fac, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 zImp.EscribirTexto(i & " " & k)
             End If
             zImp.EscribirTexto(UnVariablesTrabajo.Ralla)

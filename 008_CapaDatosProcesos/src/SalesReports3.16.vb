@@ -47,7 +47,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim Condicion As String = GroupFilterBuilder.Carga_Grupo_Terminal(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim Condicion As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If Condicion.Trim = "()" Then Condicion = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     Filtro = "Tipo = 1 AND" & Condicion & "AND " & CampoFecha & " >= " & ParametroSQL("FechaInicial") & " AND " & CampoFecha & " <= " & ParametroSQL("FechaFinal")

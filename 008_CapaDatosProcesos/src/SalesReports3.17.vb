@@ -57,7 +57,7 @@ Partial Public Class SalesReports3
 
             If Me.ParametroSQL("OpcionListar") = "'G'" Then
                 Dim sGrupos As String
-                sGrupos = GroupFilterBuilder.WhereListaGrupos(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
+                sGrupos = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
 
                 If sGrupos.Trim = "()" Then sGrupos = " (Terminal = 0) "
                 If Me.ParametroSQL("Turno") = "'T'" Then

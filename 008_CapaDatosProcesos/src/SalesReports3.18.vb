@@ -130,11 +130,11 @@ Partial Public Class SalesReports3
                     If dFechaDatosMAYU > CDate("01/01/1500") And DtDocIvaRow.Fecha <> dFechaDatosMAYU Then
                         For Irow = 0 To 999
                             If LineasMarca(Irow) = "X" Then
-                                ValorCampo = sFecha(dFechaDatosMAYU, TipoFecha.DiaMesAnyo, Nothing, 10, TipoAlineado.Izquierda)
-                                ValorCampo2 = sDecimal(LineasBase(Irow), TipoDecimales.Imp6Dec2, 2, True, False, 7, TipoAlineado.Derecha)
-                                ValorCampo3 = sDecimal(LineasIva(Irow), TipoDecimales.Imp6Dec2, 2, True, False, 4, TipoAlineado.Derecha)
-                                ValorCampo4 = sDecimal(LineasCuota(Irow), TipoDecimales.Imp6Dec2, 2, True, False, 7, TipoAlineado.Derecha)
-                                ValorCampo5 = sDecimal(LineasTotal(Irow), TipoDecimales.Imp6Dec2, 2, True, False, 8, TipoAlineado.Derecha)
+                                ValorCampo = sFecha(dFechaDatosMAYU, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda)
+                                ValorCampo2 = sDecimal(LineasBase(Irow), TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
+                                ValorCampo3 = sDecimal(LineasIva(Irow), TipoDecimales.Basico, 2, True, False, 4, TipoAlineado.Derecha)
+                                ValorCampo4 = sDecimal(LineasCuota(Irow), TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
+                                ValorCampo5 = sDecimal(LineasTotal(Irow), TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
                                 ' The date appears only on the first line of each day. Later lines
                                 ' are indented 11 spaces to match the 10-wide date plus its
                                 ' separator.
@@ -270,11 +270,11 @@ Partial Public Class SalesReports3
                 If dFechaDatosMAYU > CDate("01/01/1500") Then
                     For Irow = 0 To 999
                         If LineasMarca(Irow) = "X" Then
-                            ValorCampo = sFecha(dFechaDatosMAYU, TipoFecha.DiaMesAnyo, Nothing, 10, TipoAlineado.Izquierda)
-                            ValorCampo2 = sDecimal(LineasBase(Irow), TipoDecimales.Imp6Dec2, 2, True, False, 7, TipoAlineado.Derecha)
-                            ValorCampo3 = sDecimal(LineasIva(Irow), TipoDecimales.Imp6Dec2, 2, True, False, 4, TipoAlineado.Derecha)
-                            ValorCampo4 = sDecimal(LineasCuota(Irow), TipoDecimales.Imp6Dec2, 2, True, False, 7, TipoAlineado.Derecha)
-                            ValorCampo5 = sDecimal(LineasTotal(Irow), TipoDecimales.Imp6Dec2, 2, True, False, 8, TipoAlineado.Derecha)
+                            ValorCampo = sFecha(dFechaDatosMAYU, TipoFecha.SoloFecha, Nothing, 10, TipoAlineado.Izquierda)
+                            ValorCampo2 = sDecimal(LineasBase(Irow), TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
+                            ValorCampo3 = sDecimal(LineasIva(Irow), TipoDecimales.Basico, 2, True, False, 4, TipoAlineado.Derecha)
+                            ValorCampo4 = sDecimal(LineasCuota(Irow), TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
+                            ValorCampo5 = sDecimal(LineasTotal(Irow), TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
                             If hayepigrafeya = False Then
                                 Call aImpresion.EscribirTexto(ValorCampo & " " & ValorCampo2 & " " & ValorCampo3 & " " & ValorCampo4 & " " & ValorCampo5)
                                 hayepigrafeya = True
@@ -299,9 +299,9 @@ Partial Public Class SalesReports3
                 ' Importe starts at zero for each terminal, so this is base plus VAT for this
                 ' terminal only. For example, 100.00 + 21.00 = 121.00.
                 Importe += (TOTBASIMP + TOTIVA)
-                ValorCampo = sDecimal(TOTBASIMP, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)
-                ValorCampo2 = sDecimal(TOTIVA, TipoDecimales.Imp6Dec2, 2, True, False, 8, TipoAlineado.Derecha)
-                ValorCampo3 = sDecimal(Importe, TipoDecimales.Imp6Dec2, 2, True, False, 8, TipoAlineado.Derecha)
+                ValorCampo = sDecimal(TOTBASIMP, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                ValorCampo2 = sDecimal(TOTIVA, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
+                ValorCampo3 = sDecimal(Importe, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
 
                 Call aImpresion.EscribirTexto(Traduc(3777) & "   " & ValorCampo & "     " & ValorCampo2 & " " & ValorCampo3)
                 Call aImpresion.EscribirTexto(aIVar.Ralla)
@@ -314,10 +314,10 @@ Partial Public Class SalesReports3
                 ' Numerico2 + Numerico3.
                 For Each DtIvaContraRow In DtIva.Select("Terminal = " & CStr(Terminales(Ind_Todos)), "Numerico1")
 
-                    ValorCampo = sDecimal(DtIvaContraRow.Numerico1, TipoDecimales.Imp5Dec2, 2, True, False, 5, TipoAlineado.Izquierda)
-                    ValorCampo2 = sDecimal(DtIvaContraRow.Numerico2, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)
-                    ValorCampo3 = sDecimal(DtIvaContraRow.Numerico3, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)
-                    ValorCampo4 = sDecimal(DtIvaContraRow.Numerico2 + DtIvaContraRow.Numerico3, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)
+                    ValorCampo = sDecimal(DtIvaContraRow.Numerico1, TipoDecimales.Basico, 2, True, False, 5, TipoAlineado.Izquierda)
+                    ValorCampo2 = sDecimal(DtIvaContraRow.Numerico2, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                    ValorCampo3 = sDecimal(DtIvaContraRow.Numerico3, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                    ValorCampo4 = sDecimal(DtIvaContraRow.Numerico2 + DtIvaContraRow.Numerico3, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
                     Call aImpresion.EscribirTexto(ValorCampo & "    " & ValorCampo2 & "     " & ValorCampo3 & " " & ValorCampo4)
 
@@ -342,10 +342,10 @@ Partial Public Class SalesReports3
                 ' listing.
                 For Each DtIvaContraRow In DtNumericos1.Select
 
-                    ValorCampo = sDecimal(DtIvaContraRow.Numerico1, TipoDecimales.Imp5Dec2, 2, True, False, 5, TipoAlineado.Izquierda)
-                    ValorCampo2 = sDecimal(DtIvaContraRow.Numerico2, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)
-                    ValorCampo3 = sDecimal(DtIvaContraRow.Numerico3, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)
-                    ValorCampo4 = sDecimal(DtIvaContraRow.Numerico2 + DtIvaContraRow.Numerico3, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)
+                    ValorCampo = sDecimal(DtIvaContraRow.Numerico1, TipoDecimales.Basico, 2, True, False, 5, TipoAlineado.Izquierda)
+                    ValorCampo2 = sDecimal(DtIvaContraRow.Numerico2, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                    ValorCampo3 = sDecimal(DtIvaContraRow.Numerico3, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                    ValorCampo4 = sDecimal(DtIvaContraRow.Numerico2 + DtIvaContraRow.Numerico3, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
                     Call aImpresion.EscribirTexto(ValorCampo & "    " & ValorCampo2 & "     " & ValorCampo3 & " " & ValorCampo4)
 
                 Next

@@ -42,16 +42,16 @@ Partial Public Class SalesReports3
             ' The company block prints only when the name is set. The address, town and tax id
             ' lines then print even if they are empty.
             If CStr(Parametro("ParamNombreEmp")) <> "" Then
-                cad1 = sString(CStr(Parametro("ParamNombreEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+                cad1 = zFormatStr.sString(CStr(Parametro("ParamNombreEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 xImpresoraGeneral.EscribirTexto(cad1)
 
-                cad1 = sString(CStr(Parametro("ParamDireccionEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+                cad1 = zFormatStr.sString(CStr(Parametro("ParamDireccionEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 xImpresoraGeneral.EscribirTexto(cad1)
 
-                cad1 = sString(CStr(Parametro("ParamPoblacionEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+                cad1 = zFormatStr.sString(CStr(Parametro("ParamPoblacionEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 xImpresoraGeneral.EscribirTexto(cad1)
 
-                cad1 = sString(CStr(Parametro("ParamNifEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+                cad1 = zFormatStr.sString(CStr(Parametro("ParamNifEmp")), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 xImpresoraGeneral.EscribirTexto(cad1)
 
                 xImpresoraGeneral.EscribirTexto(" ")
@@ -127,11 +127,11 @@ Partial Public Class SalesReports3
                     If xFechaAnterior > CDate("01/01/1500") And xRs.Fecha <> xFechaAnterior Then
                         For i As Integer = 0 To 999
                             If Letra(i) = "X" Then
-                                Cad3 = sFecha(xFechaAnterior, zFormatStr.TipoFecha.Dia, TamanoCampo:=10)
-                                Cad4 = sDecimal(BaseRe(i), zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=7)
-                                Cad5 = sDecimal(Iva(i), zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=4)
-                                cad1 = sDecimal(TotalIva(i), zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=7)
-                                Cad2 = sDecimal(Tipo(i), zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=8)
+                                Cad3 = zFormatStr.sFecha(xFechaAnterior, zFormatStr.TipoFecha.SoloFecha, Longitud:=10)
+                                Cad4 = zFormatStr.sDecimal(BaseRe(i), zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=7)
+                                Cad5 = zFormatStr.sDecimal(Iva(i), zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=4)
+                                cad1 = zFormatStr.sDecimal(TotalIva(i), zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=7)
+                                Cad2 = zFormatStr.sDecimal(Tipo(i), zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=8)
 
                                 ' Only the first bucket of a day shows the date. The rest are
                                 ' indented 11 spaces, which is the 10-character date field plus
@@ -281,11 +281,11 @@ Partial Public Class SalesReports3
                 If xFechaAnterior > CDate("01/01/1500") Then
                     For i As Integer = 0 To 999
                         If Letra(i) = "X" Then
-                            Cad3 = sFecha(xFechaAnterior, zFormatStr.TipoFecha.Dia, TamanoCampo:=10)
-                            Cad4 = sDecimal(BaseRe(i), zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=7)
-                            Cad5 = sDecimal(Iva(i), zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=4)
-                            cad1 = sDecimal(TotalIva(i), zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=7)
-                            Cad2 = sDecimal(Tipo(i), zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=8)
+                            Cad3 = zFormatStr.sFecha(xFechaAnterior, zFormatStr.TipoFecha.SoloFecha, Longitud:=10)
+                            Cad4 = zFormatStr.sDecimal(BaseRe(i), zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=7)
+                            Cad5 = zFormatStr.sDecimal(Iva(i), zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=4)
+                            cad1 = zFormatStr.sDecimal(TotalIva(i), zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=7)
+                            Cad2 = zFormatStr.sDecimal(Tipo(i), zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=8)
 
                             If v = False Then
                                 xImpresoraGeneral.EscribirTexto(Cad3 & " " & Cad4 & " " & Cad5 & " " & cad1 & " " & Cad2)
@@ -310,9 +310,9 @@ Partial Public Class SalesReports3
                 ' plus tax, e.g. 500.00 + 80.00 = 580.00.
                 sTotalGeneralIva = sTotalGeneralIva + (sTotalBase + sTotalIva)
 
-                Cad3 = sDecimal(sTotalBase, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
-                Cad4 = sDecimal(sTotalIva, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=8)
-                Cad5 = sDecimal(sTotalGeneralIva, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
+                Cad3 = zFormatStr.sDecimal(sTotalBase, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
+                Cad4 = zFormatStr.sDecimal(sTotalIva, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=8)
+                Cad5 = zFormatStr.sDecimal(sTotalGeneralIva, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
 
                 xImpresoraGeneral.EscribirTexto(Traduc(3777) & "     " & Cad3 & " " & Cad4 & " " & Cad5)
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
@@ -324,9 +324,9 @@ Partial Public Class SalesReports3
                 ' Per-rate summary for this terminal, ordered by Numerico1, the value shown in the
                 ' % column.
                 For Each rTotFam As DsInformes.IvaRow In azdl.Select("Terminal = " & Terminales(Idx), "Numerico1")
-                    Cad3 = sDecimal(rTotFam.Numerico1, zFormatStr.TipoDecimales.Comas5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                    Cad4 = sDecimal(rTotFam.Numerico2, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
-                    Cad5 = sDecimal(rTotFam.Numerico3, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
+                    Cad3 = zFormatStr.sDecimal(rTotFam.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+                    Cad4 = zFormatStr.sDecimal(rTotFam.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
+                    Cad5 = zFormatStr.sDecimal(rTotFam.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
                     xImpresoraGeneral.EscribirTexto(Cad3 & "    " & Cad4 & "     " & Cad5)
                 Next rTotFam
 
@@ -344,10 +344,10 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(" ")
                 xImpresoraGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     TOTAL")
                 For Each rTotal As DsInformes.IvaRow In azdm.Select
-                    Cad3 = sDecimal(rTotal.Numerico1, zFormatStr.TipoDecimales.Comas5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                    Cad4 = sDecimal(rTotal.Numerico2, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
-                    Cad5 = sDecimal(rTotal.Numerico3, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
-                    cad1 = sDecimal(rTotal.Numerico2 + rTotal.Numerico3, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
+                    Cad3 = zFormatStr.sDecimal(rTotal.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+                    Cad4 = zFormatStr.sDecimal(rTotal.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
+                    Cad5 = zFormatStr.sDecimal(rTotal.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
+                    cad1 = zFormatStr.sDecimal(rTotal.Numerico2 + rTotal.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
                     xImpresoraGeneral.EscribirTexto(Cad3 & "    " & Cad4 & "     " & Cad5 & " " & cad1)
                 Next
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
@@ -355,7 +355,7 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(" ")
             End If
 
-            cad1 = sString(Traduc(5900), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+            cad1 = zFormatStr.sString(Traduc(5900), xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             xImpresoraGeneral.EscribirTexto(cad1)
         End Sub
 

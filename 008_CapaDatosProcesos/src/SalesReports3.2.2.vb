@@ -126,7 +126,7 @@ Partial Public Class SalesReports3
                 ' is 0 leaves nGrupo at 0, so the header repeats for each such row.
                 If nGrupo = 0 Then
                     oPDE.EscribirTexto(VT.Ralla)
-                    sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico5), zFormatStr.TipoDecimales.Numerico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
+                    sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico5), zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
                     Dim sDes As String = DepartmentLookup.ObtenerDescripcion(oDr.Numerico5, True)
                     Dim sDesc As String = CapaUtil.zFormatStr.sString(sDes, 30, zFormatStr.TipoAlineado.Izquierda)
                     oPDE.EscribirTexto(sCadena & " " & sDes)
@@ -140,11 +140,11 @@ Partial Public Class SalesReports3
                 If nGrupo <> 0 And nGrupo <> oDr.Numerico5 Then
                     oPDE.EscribirTexto(" ")
                     sCadena = CapaUtil.zFormatStr.sString(Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
-                    Dim sTotUnid As String = CapaUtil.zFormatStr.sDecimal(nUnidades, zFormatStr.TipoDecimales.D3Decimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    Dim sTotUnid As String = CapaUtil.zFormatStr.sDecimal(nUnidades, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     oPDE.EscribirTexto(sCadena & " " & sTotUnid)
 
                     sCadena = CapaUtil.zFormatStr.sString(Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                    Dim sTotImporte As String = CapaUtil.zFormatStr.sDecimal(nImporte, zFormatStr.TipoDecimales.D6Decimales, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    Dim sTotImporte As String = CapaUtil.zFormatStr.sDecimal(nImporte, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     oPDE.EscribirTexto(sCadena & " " & sTotImporte)
 
 
@@ -153,7 +153,7 @@ Partial Public Class SalesReports3
 
                     oPDE.EscribirTexto(VT.Ralla)
 
-                    sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico5), zFormatStr.TipoDecimales.Numerico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
+                    sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico5), zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
                     Dim sDes As String = DepartmentLookup.ObtenerDescripcion(oDr.Numerico5, True)
                     Dim sDesc As String = CapaUtil.zFormatStr.sString(sDes, 30, zFormatStr.TipoAlineado.Izquierda)
                     oPDE.EscribirTexto(sCadena & " " & sDes)
@@ -165,14 +165,14 @@ Partial Public Class SalesReports3
                 ' vTipImpresion 3 prints the numeric code Numerico3 and 2 prints the text Cadena1,
                 ' matching the heading chosen above.
                 If vTipImpresion = (3) Then
-                    sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico3), zFormatStr.TipoDecimales.Numerico, 0, True, False, n, zFormatStr.TipoAlineado.Izquierda)
+                    sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico3), zFormatStr.TipoDecimales.Basico, 0, True, False, n, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 If vTipImpresion = 2 Then
                     sCadena = CapaUtil.zFormatStr.sString(CStr(oDr.Cadena1), n, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 'visualizamos acumuladores
-                Dim sCantidad As String = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico1), zFormatStr.TipoDecimales.D3Decimales, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                Dim sImporte As String = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico2), zFormatStr.TipoDecimales.D6Decimales, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Dim sCantidad As String = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico1), zFormatStr.TipoDecimales.Basico, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Dim sImporte As String = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico2), zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                 oPDE.EscribirTexto(sCadena & " " & sCantidad & " " & sImporte)
 
                 nUnidades = nUnidades + CDec(oDr.Numerico1)
@@ -195,11 +195,11 @@ Partial Public Class SalesReports3
             If nGrupo > 0 Then
                 oPDE.EscribirTexto(" ")
                 sCadena = CapaUtil.zFormatStr.sString(Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
-                Dim sTotUnid As String = CapaUtil.zFormatStr.sDecimal(nUnidades, zFormatStr.TipoDecimales.D3Decimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                Dim sTotUnid As String = CapaUtil.zFormatStr.sDecimal(nUnidades, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 oPDE.EscribirTexto(sCadena & " " & sTotUnid)
 
                 sCadena = CapaUtil.zFormatStr.sString(Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                Dim sTotImporte As String = CapaUtil.zFormatStr.sDecimal(nImporte, zFormatStr.TipoDecimales.D6Decimales, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                Dim sTotImporte As String = CapaUtil.zFormatStr.sDecimal(nImporte, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 oPDE.EscribirTexto(sCadena & " " & sTotImporte)
 
                 oPDE.EscribirTexto(VT.Ralla)
@@ -208,11 +208,11 @@ Partial Public Class SalesReports3
             ' Sacamos los totales
             sCadena = CapaUtil.zFormatStr.sString(Traduc(6051), 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             ' Grand totals are printed even when there are no rows, showing zero.
-            Dim sUnidades As String = CapaUtil.zFormatStr.sDecimal(nTotUnidadesX, CapaUtil.zFormatStr.TipoDecimales.D3Decimales, 3, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Dim sUnidades As String = CapaUtil.zFormatStr.sDecimal(nTotUnidadesX, CapaUtil.zFormatStr.TipoDecimales.Basico, 3, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             oPDE.EscribirTexto(sCadena & " " & sUnidades)
 
             sCadena = CapaUtil.zFormatStr.sString(Traduc(6188), 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            Dim sImporteTotal As String = CapaUtil.zFormatStr.sDecimal(nTotImporteX, CapaUtil.zFormatStr.TipoDecimales.D6Decimales, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            Dim sImporteTotal As String = CapaUtil.zFormatStr.sDecimal(nTotImporteX, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             oPDE.EscribirTexto(sCadena & " " & sImporteTotal)
 
             oPDE.EscribirTexto(VT.Ralla)

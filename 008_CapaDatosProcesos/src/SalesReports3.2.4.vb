@@ -100,7 +100,7 @@ Partial Public Class SalesReports3
 
       If ParametroSQL("OpcionListar") = "'G'" Then
 
-        Dim GrupoCajas As String = GroupFilterBuilder.FiltroGrupoCajas(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+        Dim GrupoCajas As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
         If GrupoCajas.Trim = "()" Then GrupoCajas = " (Documentos_Lineas.Terminal = 0) "
 

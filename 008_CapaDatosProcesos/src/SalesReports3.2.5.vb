@@ -39,7 +39,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim Filtro_Grupos As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), Tabla)
+                Dim Filtro_Grupos As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), Tabla)
                 If Filtro_Grupos.Trim = "()" Then
                     Filtro_Grupos = " (" & Tabla & "Terminal = 0) "
                 End If

@@ -130,7 +130,7 @@ Partial Public Class SalesReports3
 
                 ' With 2 decimals in 5 characters, a value such as 12.50 fills the field exactly.
                 UnidadesVendidasFormateado = zFormatStr.sDecimal(Encabezado.Numerico8,
-                                                            zFormatStr.TipoDecimales.Redondo,
+                                                            zFormatStr.TipoDecimales.Basico,
                                                             2,
                                                             True,
                                                             False,
@@ -139,7 +139,7 @@ Partial Public Class SalesReports3
 
                 ' A width of 6 holds 123.45 exactly, with two decimals.
                 Dim ImporteFamiliaFormateado = zFormatStr.sDecimal(Encabezado.Numerico5,
-                                                                   zFormatStr.TipoDecimales.Redondo,
+                                                                   zFormatStr.TipoDecimales.Basico,
                                                                    2,
                                                                    True,
                                                                    False,
@@ -147,31 +147,31 @@ Partial Public Class SalesReports3
                                                                    zFormatStr.TipoAlineado.Derecha)
 
                 Dim ImportePorcentFormateado = zFormatStr.sDecimal(Encabezado.Numerico6,
-                                                                   zFormatStr.TipoDecimales.Redondo,
+                                                                   zFormatStr.TipoDecimales.Basico,
                                                                    2,
                                                                    True,
                                                                    False,
                                                                    5,
                                                                    zFormatStr.TipoAlineado.Derecha)
 
-                ' VAT, adjustments and Numerico3 use the Recortado mode with no decimals, unlike
+                ' VAT, adjustments and Numerico3 print with no decimals, unlike
                 ' the rounded two-decimal columns.
                 Dim TipoIvaFormateado = zFormatStr.sDecimal(Encabezado.Numerico2,
-                                                            zFormatStr.TipoDecimales.Recortado,
+                                                            zFormatStr.TipoDecimales.Basico,
                                                             0,
                                                             True,
                                                             False,
                                                             3,
                                                             zFormatStr.TipoAlineado.Derecha)
                 Dim AjustesFormateado = zFormatStr.sDecimal(Encabezado.Numerico1,
-                                                            zFormatStr.TipoDecimales.Recortado,
+                                                            zFormatStr.TipoDecimales.Basico,
                                                             0,
                                                             True,
                                                             False,
                                                             4,
                                                             zFormatStr.TipoAlineado.Derecha)
                 Dim ManoFormateado = zFormatStr.sDecimal(Encabezado.Numerico3,
-                                                            zFormatStr.TipoDecimales.Recortado,
+                                                            zFormatStr.TipoDecimales.Basico,
                                                             0,
                                                             True,
                                                             False,
@@ -186,7 +186,7 @@ Partial Public Class SalesReports3
 
                 ' Numerico4 gets 7 characters here, against 5 for Numerico8 on the first line.
                 UnidadesVendidasFormateado = zFormatStr.sDecimal(Encabezado.Numerico4,
-                                                            zFormatStr.TipoDecimales.Redondo,
+                                                            zFormatStr.TipoDecimales.Basico,
                                                             2,
                                                             True,
                                                             False,

@@ -118,7 +118,7 @@ Partial Public Class SalesReports3
             For aDo As Integer = 0 To Puntero
                 'Seccion(1)
                 Cadena1 = CapaUtil.zFormatStr.sString(TerminalMaintenanceValidator.DescripcionTerminal(aValores(aDo)), 40, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                Cadena3 = CapaUtil.zFormatStr.sDecimal(aValores(aDo), CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Cadena3 = CapaUtil.zFormatStr.sDecimal(aValores(aDo), CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 Impresora.EscribirTexto(Cadena3 & " " & Cadena1)
 
                 'Seccion(2)
@@ -132,17 +132,17 @@ Partial Public Class SalesReports3
                             Cadena1 = CapaUtil.zFormatStr.sString("BARRA", 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                             Cadena3 = " "
                         Else
-                            Cadena1 = CapaUtil.zFormatStr.sDecimal(Fila.Salon_Barra, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                            Cadena3 = CapaUtil.zFormatStr.sDecimal(Fila.Mesa, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 4, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                            Cadena1 = CapaUtil.zFormatStr.sDecimal(Fila.Salon_Barra, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                            Cadena3 = CapaUtil.zFormatStr.sDecimal(Fila.Mesa, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 4, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                         End If
                     End If
                     Cadena4 = CapaUtil.zFormatStr.sFecha(Fila.Hora, CapaUtil.zFormatStr.TipoFecha.Larga, Nothing, 20, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                    Cadena5 = CapaUtil.zFormatStr.sDecimal(Fila.Forma_Pago, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    Cadena5 = CapaUtil.zFormatStr.sDecimal(Fila.Forma_Pago, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     ' The payment method number in Cadena5 is followed by its name, laid out in 10
                     ' columns.
                     Cadena6 = CapaUtil.zFormatStr.sString(PaymentFormNames.FindPaymentMethod(Fila.Forma_Pago), 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    Cadena8 = CapaUtil.zFormatStr.sDecimal(Fila.Importe, CapaUtil.zFormatStr.TipoDecimales.EstiloEuroOpcionIntentaDecimales, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                    Cadena9 = CapaUtil.zFormatStr.sDecimal(Fila.Empleado, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    Cadena8 = CapaUtil.zFormatStr.sDecimal(Fila.Importe, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    Cadena9 = CapaUtil.zFormatStr.sDecimal(Fila.Empleado, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 2, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     If AppConfiguration.UsaSalones() OrElse AppConfiguration.UsaMesas() Then
                         Impresora.EscribirTexto(Cadena1 & " " & Cadena2 & " " & Cadena3 & " " & _
                                                 Cadena4 & " " & Cadena5 & " " & _

@@ -123,14 +123,14 @@ Partial Public Class SalesReports3
                 ' Type 1 uses Numerico3 with no decimals as the label. Type 2 uses the text in
                 ' Cadena1.
                 If TipoListado = 1 Then
-                    D1 = zFormatStr.sDecimal(dr.Numerico3, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, Anchod, zFormatStr.TipoAlineado.DerechaSinEspacios)
+                    D1 = zFormatStr.sDecimal(dr.Numerico3, zFormatStr.TipoDecimales.Basico, 0, True, False, Anchod, zFormatStr.TipoAlineado.Derecha)
                 End If
                 If TipoListado = 2 Then
-                    D1 = zFormatStr.sString(dr.Cadena1, Anchod, zFormatStr.TipoAlineado.DerechaSinEspacios)
+                    D1 = zFormatStr.sString(dr.Cadena1, Anchod, zFormatStr.TipoAlineado.Derecha)
                 End If
-                D2 = zFormatStr.sDecimal(dr.Numerico1, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 8, zFormatStr.TipoAlineado.Izquierda)
-                D3 = zFormatStr.sDecimal(dr.Numerico2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 8, zFormatStr.TipoAlineado.Izquierda)
-                D4 = zFormatStr.sDecimal(dr.Numerico4, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 8, zFormatStr.TipoAlineado.Izquierda)
+                D2 = zFormatStr.sDecimal(dr.Numerico1, zFormatStr.TipoDecimales.Basico, 3, True, False, 8, zFormatStr.TipoAlineado.Izquierda)
+                D3 = zFormatStr.sDecimal(dr.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Izquierda)
+                D4 = zFormatStr.sDecimal(dr.Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Izquierda)
                 ET.EscribirTexto(D1 & " " & D2 & " " & D3 & " " & D4)
                 ' These totals start at zero, so an empty table prints zero totals.
                 ud += dr.Numerico1
@@ -139,14 +139,14 @@ Partial Public Class SalesReports3
             Next
             ET.EscribirTexto(Datos.Ralla)
             ' The totals use a fixed 20 + 1 + 11 = 32 characters whatever the page width.
-            D1 = zFormatStr.sString(Traduc(5986), 20, zFormatStr.TipoAlineado.DerechaSinEspacios)
-            D2 = zFormatStr.sDecimal(ud, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
+            D1 = zFormatStr.sString(Traduc(5986), 20, zFormatStr.TipoAlineado.Derecha)
+            D2 = zFormatStr.sDecimal(ud, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
             ET.EscribirTexto(D1 & " " & D2)
-            D1 = zFormatStr.sString(Traduc(5994), 20, zFormatStr.TipoAlineado.DerechaSinEspacios)
-            D2 = zFormatStr.sDecimal(imp, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
+            D1 = zFormatStr.sString(Traduc(5994), 20, zFormatStr.TipoAlineado.Derecha)
+            D2 = zFormatStr.sDecimal(imp, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
             ET.EscribirTexto(D1 & " " & D2)
-            D1 = zFormatStr.sString(Traduc(5995), 20, zFormatStr.TipoAlineado.DerechaSinEspacios)
-            D2 = zFormatStr.sDecimal(par, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
+            D1 = zFormatStr.sString(Traduc(5995), 20, zFormatStr.TipoAlineado.Derecha)
+            D2 = zFormatStr.sDecimal(par, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
             ET.EscribirTexto(D1 & " " & D2)
             ET.EscribirTexto(Datos.Ralla)
 
@@ -274,13 +274,13 @@ Partial Public Class SalesReports3
                 ' blank label rather than the previous row's label.
                 D1 = ""
                 If TipoListado = 1 Then
-                    D1 = zFormatStr.sDecimal(dr.Numerico3, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, Anchod, zFormatStr.TipoAlineado.DerechaSinEspacios)
+                    D1 = zFormatStr.sDecimal(dr.Numerico3, zFormatStr.TipoDecimales.Basico, 0, True, False, Anchod, zFormatStr.TipoAlineado.Derecha)
                 End If
                 If TipoListado = 2 Then
-                    D1 = zFormatStr.sString(dr.Cadena1, Anchod, zFormatStr.TipoAlineado.DerechaSinEspacios)
+                    D1 = zFormatStr.sString(dr.Cadena1, Anchod, zFormatStr.TipoAlineado.Derecha)
                 End If
-                D2 = zFormatStr.sDecimal(dr.Numerico1, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 10, zFormatStr.TipoAlineado.Izquierda)
-                D3 = zFormatStr.sDecimal(dr.Numerico2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
+                D2 = zFormatStr.sDecimal(dr.Numerico1, zFormatStr.TipoDecimales.Basico, 3, True, False, 10, zFormatStr.TipoAlineado.Izquierda)
+                D3 = zFormatStr.sDecimal(dr.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
                 ET.EscribirTexto(D1 & " " & D2 & " " & D3)
                 ' The units and amount totals both start at zero. An empty table prints zeros.
                 ud += dr.Numerico1
@@ -288,11 +288,11 @@ Partial Public Class SalesReports3
             Next
             ET.EscribirTexto(Datos.Ralla)
             ' The total lines use a fixed 32-character layout rather than the page width.
-            D1 = zFormatStr.sString(Traduc(5986), 20, zFormatStr.TipoAlineado.DerechaSinEspacios)
-            D2 = zFormatStr.sDecimal(ud, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
+            D1 = zFormatStr.sString(Traduc(5986), 20, zFormatStr.TipoAlineado.Derecha)
+            D2 = zFormatStr.sDecimal(ud, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
             ET.EscribirTexto(D1 & " " & D2)
-            D1 = zFormatStr.sString(Traduc(5899), 20, zFormatStr.TipoAlineado.DerechaSinEspacios)
-            D2 = zFormatStr.sDecimal(imp, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
+            D1 = zFormatStr.sString(Traduc(5899), 20, zFormatStr.TipoAlineado.Derecha)
+            D2 = zFormatStr.sDecimal(imp, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Izquierda)
             ET.EscribirTexto(D1 & " " & D2)
             ET.EscribirTexto(Datos.Ralla)
 

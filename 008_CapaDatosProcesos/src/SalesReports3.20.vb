@@ -43,7 +43,7 @@ Partial Public Class SalesReports3
             ' Filtramos Por Listado de Grupos
             '===============================================
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim cListadoTerminales = GroupFilterBuilder.cTablasListadoGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim cListadoTerminales = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' Same empty-list handling as in the terminal list option.
                 If cListadoTerminales.Trim = "()" Then cListadoTerminales = " (Terminal = 0) "
                 cWhere = "Tipo = 5 AND" & cListadoTerminales & "AND " & cFechaTicket & " >= " & ParametroSQL("FechaInicial") & " AND " & cFechaTicket & " <= " & ParametroSQL("FechaFinal")

@@ -530,16 +530,16 @@ Partial Public Class SalesReports3
 			For Each linea In azdv
 				' azdv rows are in date order, so the day header prints once per date.
 				If linea.Fecha <> fechaAnterior Then
-					col1 = zFormatStr.sFecha(linea.Fecha, zFormatStr.TipoFecha.DiaStr, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+					col1 = zFormatStr.sFecha(linea.Fecha, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
 					col2 = zFormatStr.sString(linea.Cadena1, 40, zFormatStr.TipoAlineado.Izquierda)
 					impresion.EscribirTexto(col1 & " " & col2)
 				End If
-				col1 = zFormatStr.sDecimal(linea.Numerico1, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-				col2 = zFormatStr.sDecimal(linea.Numerico2, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 5, zFormatStr.TipoAlineado.Derecha)
-				col3 = zFormatStr.sDecimal(linea.Numerico3, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+				col1 = zFormatStr.sDecimal(linea.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+				col2 = zFormatStr.sDecimal(linea.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Derecha)
+				col3 = zFormatStr.sDecimal(linea.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
 				' Line total is base plus VAT.
-				col4 = zFormatStr.sDecimal((linea.Numerico1 + linea.Numerico3), zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-				numtickets = zFormatStr.sDecimal(linea.NumericoInt1, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+				col4 = zFormatStr.sDecimal((linea.Numerico1 + linea.Numerico3), zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+				numtickets = zFormatStr.sDecimal(linea.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
 				impresion.EscribirTexto(col1 & " " & col2 & " " & col3 & " " & col4 & " " & numtickets)
 				totalBase += linea.Numerico1
 				totalCuota += linea.Numerico3
@@ -549,9 +549,9 @@ Partial Public Class SalesReports3
 
 			' The grand total repeats the per-line sum, base plus VAT over every printed line.
 			Dim total As Decimal = totalBase + totalCuota
-			col1 = zFormatStr.sDecimal(totalBase, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-			col2 = zFormatStr.sDecimal(totalCuota, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-			col3 = zFormatStr.sDecimal(total, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+			col1 = zFormatStr.sDecimal(totalBase, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+			col2 = zFormatStr.sDecimal(totalCuota, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+			col3 = zFormatStr.sDecimal(total, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 			impresion.EscribirTexto(col1 & "       " & col2 & " " & col3)
 			impresion.EscribirTexto(vt.Ralla)
 			impresion.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & aayk, vt.Ancho, zFormatStr.TipoAlineado.Centro))
@@ -559,9 +559,9 @@ Partial Public Class SalesReports3
 			impresion.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & aayk)
 			' Summary lines come from azdu: rate, base and VAT per rate for the whole period.
 			For Each lin2 As CapaDatosProcesos.DsInformes.IvaRow In azdu
-				col1 = zFormatStr.sDecimal(lin2.Numerico1, zFormatStr.TipoDecimales.Porcentajes, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-				col2 = zFormatStr.sDecimal(lin2.Numerico2, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-				col3 = zFormatStr.sDecimal(lin2.Numerico3, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+				col1 = zFormatStr.sDecimal(lin2.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+				col2 = zFormatStr.sDecimal(lin2.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+				col3 = zFormatStr.sDecimal(lin2.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 				impresion.EscribirTexto(col1 & "    " & col2 & "     " & col3)
 			Next
 			impresion.EscribirTexto(vt.Ralla)

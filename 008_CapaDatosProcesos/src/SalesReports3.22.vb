@@ -38,7 +38,7 @@ Partial Public Class SalesReports3
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
                 ' Same pattern as the site option, but the terminal range bounds a group.
-                Dim filtro As String = GroupFilterBuilder.Filtro_EntreLocales_Gestion(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim filtro As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 If filtro.Trim = "()" Then
                     filtro = " (Documentos_Lineas.Terminal = 0) "
                 End If
@@ -218,12 +218,12 @@ Partial Public Class SalesReports3
                 oDtGeneral = DR
 
                 str1 = CapaUtil.zFormatStr.sString(oDtGeneral.Cadena1, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                str2 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico1, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                str2 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 str3 = "   "
-                str4 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico3, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                str5 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico4, CapaUtil.zFormatStr.TipoDecimales.DosDecimales, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                str6 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico5, CapaUtil.zFormatStr.TipoDecimales.DosDecimales, 2, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                str7 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico6, CapaUtil.zFormatStr.TipoDecimales.DosDecimales, 2, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                str4 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                str5 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico4, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                str6 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico5, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                str7 = CapaUtil.zFormatStr.sDecimal(oDtGeneral.Numerico6, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 Imp.EscribirTexto(str1 & " " & str2 & " " & str3 & " " & str4 & " " & str5 & " " & str6 & " " & str7)
 
@@ -244,11 +244,11 @@ Partial Public Class SalesReports3
             Imp.EscribirTexto(str1 & " " & str2)
 
             str1 = CapaUtil.zFormatStr.sString(Traduc(6568), 22, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            str2 = CapaUtil.zFormatStr.sDecimal(txCosteTeoPLU, CapaUtil.zFormatStr.TipoDecimales.DosDecimales, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            str2 = CapaUtil.zFormatStr.sDecimal(txCosteTeoPLU, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(str1 & " " & str2)
 
             str1 = CapaUtil.zFormatStr.sString(Traduc(6569), 22, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            str2 = CapaUtil.zFormatStr.sDecimal(txCosteRealPLU, CapaUtil.zFormatStr.TipoDecimales.DosDecimales, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            str2 = CapaUtil.zFormatStr.sDecimal(txCosteRealPLU, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(str1 & " " & str2)
 
             Imp.EscribirTexto(tVars.Ralla)

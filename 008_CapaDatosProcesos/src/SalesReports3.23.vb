@@ -97,7 +97,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'G'" Then
                 ' The group filter is built from the TerminalInicial and TerminalFinal parameters.
-                Dim zWhereProductos As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim zWhereProductos As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 If zWhereProductos.Trim = "()" Then
                     zWhereProductos = " (Documentos_Lineas.Terminal = 0) "
                 End If

@@ -141,7 +141,7 @@ Partial Public Class SalesReports3
                     Report.EscribirTexto(sCadAux2)
                     Report.EscribirTexto(VarTrabajo.Ralla)
 
-                    sCadAux2 = zFormatStr.sDecimal(oFila.Numerico1, zFormatStr.TipoDecimales.Entero, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    sCadAux2 = zFormatStr.sDecimal(oFila.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                     Report.EscribirTexto(Traduc(4270) & sCadAux2)
                     Report.EscribirTexto(Traduc(3369).ToUpper & "           " & Traduc(3370).ToUpper & "     " & Traduc(6592))
                     Report.EscribirTexto(VarTrabajo.Ralla)
@@ -153,18 +153,18 @@ Partial Public Class SalesReports3
 
                         Report.EscribirTexto(VarTrabajo.Ralla)
                         sCadAux1 = zFormatStr.sString(Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                        sCadAux2 = zFormatStr.sDecimal(LineaTotalUnidades, zFormatStr.TipoDecimales.Decimal2, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                        sCadAux2 = zFormatStr.sDecimal(LineaTotalUnidades, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                         Report.EscribirTexto(sCadAux1 & " " & sCadAux2)
 
                         sCadAux1 = zFormatStr.sString(Traduc(6593), 20, zFormatStr.TipoAlineado.Izquierda)
-                        sCadAux2 = zFormatStr.sDecimal(LineaTotalEuros, zFormatStr.TipoDecimales.Decimal2, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                        sCadAux2 = zFormatStr.sDecimal(LineaTotalEuros, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                         Report.EscribirTexto(sCadAux1 & " " & sCadAux2)
                         Report.EscribirTexto(VarTrabajo.Ralla)
 
                         LineaTotalEuros = 0 : LineaTotalUnidades = 0
 
                         'Ponemos una cabecera con el Grupo
-                        sCadAux2 = zFormatStr.sDecimal(oFila.Numerico1, zFormatStr.TipoDecimales.Entero, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                        sCadAux2 = zFormatStr.sDecimal(oFila.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                         Report.EscribirTexto(Traduc(4270) & sCadAux2)
                         Report.EscribirTexto(Traduc(3369).ToUpper & "           " & Traduc(3370).ToUpper & "     " & Traduc(6592))
                         Report.EscribirTexto(VarTrabajo.Ralla)
@@ -183,11 +183,11 @@ Partial Public Class SalesReports3
                     Report.EscribirTexto(VarTrabajo.Ralla)
 
                     sCadAux1 = zFormatStr.sString(Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                    sCadAux2 = zFormatStr.sDecimal(LineaTotalUnidades, zFormatStr.TipoDecimales.Decimal2, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    sCadAux2 = zFormatStr.sDecimal(LineaTotalUnidades, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     Report.EscribirTexto(sCadAux1 & " " & sCadAux2)
 
                     sCadAux1 = zFormatStr.sString(Traduc(6593), 20, zFormatStr.TipoAlineado.Izquierda)
-                    sCadAux2 = zFormatStr.sDecimal(LineaTotalEuros, zFormatStr.TipoDecimales.Decimal2, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                    sCadAux2 = zFormatStr.sDecimal(LineaTotalEuros, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                     Report.EscribirTexto(sCadAux1 & " " & sCadAux2)
                     Report.EscribirTexto(VarTrabajo.Ralla)
 
@@ -202,7 +202,7 @@ Partial Public Class SalesReports3
                     Report.EscribirTexto(sCadAux2)
                     Report.EscribirTexto(VarTrabajo.Ralla)
 
-                    sCadAux2 = zFormatStr.sDecimal(oFila.Numerico1, zFormatStr.TipoDecimales.Entero, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    sCadAux2 = zFormatStr.sDecimal(oFila.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                     Report.EscribirTexto(Traduc(4270) & sCadAux2)
                     Report.EscribirTexto(Traduc(3369).ToUpper & "           " & Traduc(3370).ToUpper & "     " & Traduc(6592))
                     Report.EscribirTexto(VarTrabajo.Ralla)
@@ -211,9 +211,9 @@ Partial Public Class SalesReports3
                     LineaTotalEuros = 0
                 End If
 
-                sCadAux1 = zFormatStr.sFecha(oFila.Fecha, zFormatStr.TipoFecha.Fecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
-                sCadAux2 = zFormatStr.sDecimal(oFila.Numerico3, zFormatStr.TipoDecimales.Decimal2, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
-                sCadAux3 = zFormatStr.sDecimal(oFila.Numerico4, zFormatStr.TipoDecimales.Decimal2, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                sCadAux1 = zFormatStr.sFecha(oFila.Fecha, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                sCadAux2 = zFormatStr.sDecimal(oFila.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                sCadAux3 = zFormatStr.sDecimal(oFila.Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
 
                 Report.EscribirTexto(sCadAux1 & " " & sCadAux2 & " " & sCadAux3)
 
@@ -235,11 +235,11 @@ Partial Public Class SalesReports3
                 Report.EscribirTexto(VarTrabajo.Ralla)
 
                 sCadAux1 = zFormatStr.sString(Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                sCadAux2 = zFormatStr.sDecimal(LineaTotalUnidades, zFormatStr.TipoDecimales.Decimal2, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                sCadAux2 = zFormatStr.sDecimal(LineaTotalUnidades, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 Report.EscribirTexto(sCadAux1 & " " & sCadAux2)
 
                 sCadAux1 = zFormatStr.sString(Traduc(6587), 20, zFormatStr.TipoAlineado.Izquierda)
-                sCadAux2 = zFormatStr.sDecimal(LineaTotalEuros, zFormatStr.TipoDecimales.Decimal2, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
+                sCadAux2 = zFormatStr.sDecimal(LineaTotalEuros, zFormatStr.TipoDecimales.Basico, 2, True, False, 12, zFormatStr.TipoAlineado.Derecha)
                 Report.EscribirTexto(sCadAux1 & " " & sCadAux2)
 
                 LineaTotalEuros = 0 : LineaTotalUnidades = 0

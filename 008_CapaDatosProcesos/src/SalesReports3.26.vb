@@ -144,7 +144,7 @@ Partial Public Class SalesReports3
                         'Linea de Total
                         Imp.EscribirTexto(Ur.Ralla)
                         sSalon = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                        sMesa = zFormatStr.sDecimal(dTotal, zFormatStr.TipoDecimales.Comun, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                        sMesa = zFormatStr.sDecimal(dTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                         Imp.EscribirTexto(sSalon & " " & sMesa)
                         Imp.EscribirTexto(Ur.Ralla)
                     End If
@@ -152,8 +152,8 @@ Partial Public Class SalesReports3
                     If drAnulaciones.Salon = 0D And drAnulaciones.Mesa = 0D Then
                         Imp.EscribirTexto(Traducs.Traducs.Traduc(6671))
                     Else
-                        sSalon = zFormatStr.sDecimal(drAnulaciones.Salon, zFormatStr.TipoDecimales.ConCeros_, 0, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                        sMesa = zFormatStr.sDecimal(drAnulaciones.Mesa, zFormatStr.TipoDecimales.ConCeros_, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
+                        sSalon = zFormatStr.sDecimal(drAnulaciones.Salon, zFormatStr.TipoDecimales.Basico, 0, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+                        sMesa = zFormatStr.sDecimal(drAnulaciones.Mesa, zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
                         Imp.EscribirTexto(Traducs.Traducs.Traduc(3979) & " " & sSalon & "   " & Traducs.Traducs.Traduc(3980) & " " & sMesa)
                     End If
                     Imp.EscribirTexto(Traducs.Traducs.Traduc(1375) & "  T   " & Traducs.Traducs.Traduc(3531).ToUpper() & " " & sCTotal & "  " & Traducs.Traducs.Traduc(3370).ToUpper() & " TL C D")
@@ -165,11 +165,11 @@ Partial Public Class SalesReports3
                     dTotal = 0D
                 End If
 
-                sHora = zFormatStr.sFecha(drAnulaciones.Hora_Anulacion, zFormatStr.TipoFecha.zHoraSin_Segundos, Nothing, 5, zFormatStr.TipoAlineado.Izquierda)
-                sTurno = zFormatStr.sDecimal(drAnulaciones.Turno, zFormatStr.TipoDecimales.ConCeros_, 0, True, False, 1, zFormatStr.TipoAlineado.Centro)
-                sCamarero = zFormatStr.sDecimal(drAnulaciones.Empleado_Anulacion, zFormatStr.TipoDecimales.ConCeros_, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                sHora = zFormatStr.sFecha(drAnulaciones.Hora_Anulacion, zFormatStr.TipoFecha.SoloHoraMin, Nothing, 5, zFormatStr.TipoAlineado.Izquierda)
+                sTurno = zFormatStr.sDecimal(drAnulaciones.Turno, zFormatStr.TipoDecimales.Basico, 0, True, False, 1, zFormatStr.TipoAlineado.Centro)
+                sCamarero = zFormatStr.sDecimal(drAnulaciones.Empleado_Anulacion, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
                 sDescripcion = zFormatStr.sString(drAnulaciones.Descripcion, lInicioDes, zFormatStr.TipoAlineado.Izquierda)
-                sImporte = zFormatStr.sDecimal(drAnulaciones.Total_Linea, zFormatStr.TipoDecimales.Comun, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                sImporte = zFormatStr.sDecimal(drAnulaciones.Total_Linea, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
 
                 ' Only the four 0/1 combinations set a code. Any other value leaves sTipoAnt as
                 ' the previous row left it ("S"/"N"), or "" on the first row.
@@ -211,7 +211,7 @@ Partial Public Class SalesReports3
             If bEsta Then
                 Imp.EscribirTexto(Ur.Ralla)
                 sSalon = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                sMesa = zFormatStr.sDecimal(dTotal, zFormatStr.TipoDecimales.Comun, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                sMesa = zFormatStr.sDecimal(dTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(sSalon & " " & sMesa)
                 Imp.EscribirTexto(Ur.Ralla)
             End If

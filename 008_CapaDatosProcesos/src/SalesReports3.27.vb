@@ -114,9 +114,9 @@ Partial Public Class SalesReports3
                 Dim strTurno As String = Convert.ToInt32(xLiGeneral.Numerico5) & "-" & Convert.ToInt32(xLiGeneral.Numerico6)
                 linea = sString(strMensaje, numD, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 NifCif = sString(strTurno, 5, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                cajeros = sDecimal(xLiGeneral.Numerico2, CapaUtil.zFormatStr.TipoDecimales.BaseImp, 3, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                cajeros = sDecimal(xLiGeneral.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 3, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
-                ImporteCom = sDecimal(xLiGeneral.Numerico1, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                ImporteCom = sDecimal(xLiGeneral.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 ListadoImpresion.EscribirTexto(linea & " " & NifCif & " " & cajeros & " " & ImporteCom)
                 ' Numerico2 is totalled at 3 decimals and Numerico1 at 2 decimals, matching how
@@ -127,11 +127,11 @@ Partial Public Class SalesReports3
             Next
             ListadoImpresion.EscribirTexto(vt.Ralla)
             linea = sString(Traduc(5986), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            NifCif = sDecimal(decImporteTotal, TipoDecimales.BaseImp, 3, True, False, 11, TipoAlineado.Derecha)
+            NifCif = sDecimal(decImporteTotal, TipoDecimales.Basico, 3, True, False, 11, TipoAlineado.Derecha)
             ListadoImpresion.EscribirTexto(linea & " " & NifCif)
 
             linea = sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            NifCif = sDecimal(decComenTotal, TipoDecimales.ImpPesVol, 2, True, False, 11, TipoAlineado.Derecha)
+            NifCif = sDecimal(decComenTotal, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
             ListadoImpresion.EscribirTexto(linea & " " & NifCif)
 
             ListadoImpresion.EscribirTexto(vt.Ralla)
@@ -186,7 +186,7 @@ Partial Public Class SalesReports3
             End If
             ' Para grupos
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim StrLista As String = GroupFilterBuilder.Lista_Grupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim StrLista As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If StrLista.Trim = "()" Then StrLista = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     StrFiltro = "Tipo <> 4 AND" & StrLista & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")
@@ -351,7 +351,7 @@ Partial Public Class SalesReports3
             For Each xLiDepPlus In DeparPlus_dt.Select("", "Numerico2")
                 linea = sString(xLiDepPlus.Cadena2, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 cajeros = sInteger(xLiDepPlus.NumericoInt1, True, 5, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                Dim ImporteCom As String = sDecimal(xLiDepPlus.Numerico1, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Dim ImporteCom As String = sDecimal(xLiDepPlus.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 ' The average ticket is amount divided by tickets, for example 150.00 / 6 = 25.00.
                 ' A slot with no tickets prints 0 instead of dividing by zero.
@@ -361,7 +361,7 @@ Partial Public Class SalesReports3
                     decMedia = 0
                 End If
 
-                Dim decMediaCom As String = sDecimal(decMedia, CapaUtil.zFormatStr.TipoDecimales.ImpPesVol, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Dim decMediaCom As String = sDecimal(decMedia, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 ListadoImpresion.EscribirTexto(linea & " " & cajeros & " " & ImporteCom & " " & decMediaCom)
                 ' This total adds up ticket counts, not amounts.
                 decImporteTotal = decImporteTotal + xLiDepPlus.NumericoInt1
@@ -369,11 +369,11 @@ Partial Public Class SalesReports3
             Next
             ListadoImpresion.EscribirTexto(vt.Ralla)
             linea = sString(Traduc(6241), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            NifCif = sDecimal(decImporteTotal, TipoDecimales.BaseImp, 3, True, False, 11, TipoAlineado.Derecha)
+            NifCif = sDecimal(decImporteTotal, TipoDecimales.Basico, 3, True, False, 11, TipoAlineado.Derecha)
             ListadoImpresion.EscribirTexto(linea & " " & NifCif)
 
             linea = sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            NifCif = sDecimal(decComenTotal, TipoDecimales.ImpPesVol, 2, True, False, 11, TipoAlineado.Derecha)
+            NifCif = sDecimal(decComenTotal, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
             ListadoImpresion.EscribirTexto(linea & " " & NifCif)
 
             ListadoImpresion.EscribirTexto(vt.Ralla)

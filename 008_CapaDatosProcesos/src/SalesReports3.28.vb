@@ -45,7 +45,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim Lista As String = GroupFilterBuilder.TerminalesDeGestion(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim Lista As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If Lista.Trim = "()" Then Lista = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     Where2 = Lista & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND " &

@@ -150,9 +150,9 @@ Partial Public Class SalesReports3
                                 ' current row.
                                 For Each DrDesg As DsInformes.IvaRow In azfd.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
 
-                                    sTxt = sDecimal(DrDesg.Numerico1, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
-                                    sTxt2 = sDecimal(DrDesg.Numerico2, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
-                                    sTxt3 = sDecimal(DrDesg.Numerico3, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
+                                    sTxt = sDecimal(DrDesg.Numerico1, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
+                                    sTxt2 = sDecimal(DrDesg.Numerico2, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
+                                    sTxt3 = sDecimal(DrDesg.Numerico3, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
 
                                     impresion.EscribirTexto(sTxt & "  " & sTxt2 & "  " & sTxt3)
                                 Next
@@ -195,12 +195,12 @@ Partial Public Class SalesReports3
                         ' a whole-number count.
                         sTxt = "(" & Dr.Cadena1 & "-" & Dr.Cadena2 & ")"
                         sTxt2 = sString(sTxt, 30, TipoAlineado.Izquierda)
-                        sTxt3 = sDecimal(Dr.Numerico2, TipoDecimales.SinDecimales, 0, True, False, 8, TipoAlineado.Derecha)
+                        sTxt3 = sDecimal(Dr.Numerico2, TipoDecimales.Basico, 0, True, False, 8, TipoAlineado.Derecha)
 
                         impresion.EscribirTexto(sTxt2 & "  " & sTxt3)
 
                         sTxt = sString(Traduc(5899), 30, TipoAlineado.Izquierda)
-                        sTxt2 = sDecimal(Dr.Numerico1, TipoDecimales.ExistenciasGrande, 2, True, False, 8, TipoAlineado.Derecha)
+                        sTxt2 = sDecimal(Dr.Numerico1, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
 
                         impresion.EscribirTexto(sTxt & "  " & sTxt2)
                         ' This is set after printing so the next row compares against this one's
@@ -223,9 +223,9 @@ Partial Public Class SalesReports3
 
                     For Each DrDesg As DsInformes.IvaRow In azfd.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
 
-                        sTxt = sDecimal(DrDesg.Numerico1, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
-                        sTxt2 = sDecimal(DrDesg.Numerico2, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
-                        sTxt3 = sDecimal(DrDesg.Numerico3, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
+                        sTxt = sDecimal(DrDesg.Numerico1, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
+                        sTxt2 = sDecimal(DrDesg.Numerico2, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
+                        sTxt3 = sDecimal(DrDesg.Numerico3, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
 
                         impresion.EscribirTexto(sTxt & "  " & sTxt2 & "  " & sTxt3)
 
@@ -252,16 +252,16 @@ Partial Public Class SalesReports3
                 Dim nDife As Decimal = nTotF - nTotS
 
                 sTxt = sString(Traduc(6842), 29, TipoAlineado.Izquierda)
-                sTxt2 = sDecimal(nTotF, TipoDecimales.ExistenciasGrande, 2, True, False, 10, TipoAlineado.Derecha)
+                sTxt2 = sDecimal(nTotF, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
                 impresion.EscribirTexto(sTxt & " " & sTxt2)
 
                 sTxt = sString(Traduc(6843), 29, TipoAlineado.Izquierda)
-                sTxt2 = sDecimal(nTotS, TipoDecimales.ExistenciasGrande, 2, True, False, 10, TipoAlineado.Derecha)
+                sTxt2 = sDecimal(nTotS, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
                 impresion.EscribirTexto(sTxt & " " & sTxt2)
                 sTxt = sString(Traduc(1484), 29, TipoAlineado.Izquierda)
-                sTxt2 = sDecimal(nDife, TipoDecimales.ExistenciasGrande, 2, True, False, 10, TipoAlineado.Derecha)
+                sTxt2 = sDecimal(nDife, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
                 impresion.EscribirTexto(sTxt & " " & sTxt2)
 
                 'Linea de punteado
@@ -294,9 +294,9 @@ Partial Public Class SalesReports3
                 'Calculo los luiquidos
                 For ITemp = 1 To 99
                     If ListCan(ITemp) > 0 Then
-                        sTxt = sDecimal(ListCantid(ITemp), TipoDecimales.SinDecimales, 0, True, False, 5, TipoAlineado.Izquierda)
+                        sTxt = sDecimal(ListCantid(ITemp), TipoDecimales.Basico, 0, True, False, 5, TipoAlineado.Izquierda)
                         sTxt2 = sString(ListDescr(ITemp), 23, TipoAlineado.Izquierda)
-                        sTxt3 = sDecimal(ListTotal(ITemp), TipoDecimales.ExistenciasGrande, 2, True, False, 10, TipoAlineado.Derecha)
+                        sTxt3 = sDecimal(ListTotal(ITemp), TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
                         impresion.EscribirTexto(sTxt & " " & sTxt2 & " " & sTxt3)
                         ' The grand total is the sum of the printed method totals. For example,
@@ -309,7 +309,7 @@ Partial Public Class SalesReports3
                 impresion.EscribirTexto(" ")
 
                 sTxt = sString(Traduc(1384), 27, TipoAlineado.Izquierda)
-                sTxt2 = sDecimal(ToTodo, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
+                sTxt2 = sDecimal(ToTodo, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
 
                 impresion.EscribirTexto(sTxt & " " & sTxt2)
                 impresion.EscribirTexto(vars.Ralla)
@@ -370,7 +370,7 @@ Partial Public Class SalesReports3
             End If
             If CStr(ParametroSQL("OpcionListar")) = "'G'" Then
                 Dim terminalesElemLista As String
-                terminalesElemLista = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                terminalesElemLista = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If terminalesElemLista.Trim = "()" Then terminalesElemLista = " (Terminal = 0) "
 
                 If CStr(ParametroSQL("Turno")) = "'T'" Then

@@ -121,7 +121,7 @@ Partial Public Class SalesReports3
                                                     zFormatStr.TipoAlineado.Izquierda)
 
                 Dim TotCantFormateado = zFormatStr.sDecimal(Rec.Numerico8,
-                                                              zFormatStr.TipoDecimales.Redondo,
+                                                              zFormatStr.TipoDecimales.Basico,
                                                               2,
                                                               True,
                                                               False,
@@ -129,7 +129,7 @@ Partial Public Class SalesReports3
                                                               zFormatStr.TipoAlineado.Derecha)
 
                 Dim TotImptFormateado = zFormatStr.sDecimal(Rec.Numerico5,
-                                                              zFormatStr.TipoDecimales.Redondo,
+                                                              zFormatStr.TipoDecimales.Basico,
                                                               2,
                                                               True,
                                                               False,
@@ -137,7 +137,7 @@ Partial Public Class SalesReports3
                                                               zFormatStr.TipoAlineado.Derecha)
 
                 Dim TotPorcFormateado = zFormatStr.sDecimal(Rec.Numerico6,
-                                                              zFormatStr.TipoDecimales.Redondo,
+                                                              zFormatStr.TipoDecimales.Basico,
                                                               2,
                                                               True,
                                                               False,
@@ -161,21 +161,21 @@ Partial Public Class SalesReports3
             ' The total fields use the row widths 6, 7 and 6 so that they align with the figures
             ' above.
             Dim TtCant As String = zFormatStr.sDecimal(CantCadena3,
-                                                              zFormatStr.TipoDecimales.Redondo,
+                                                              zFormatStr.TipoDecimales.Basico,
                                                               2,
                                                               True,
                                                               False,
                                                               6,
                                                               zFormatStr.TipoAlineado.Derecha)
             Dim TtImpt As String = zFormatStr.sDecimal(ImpCadena3,
-                                                              zFormatStr.TipoDecimales.Redondo,
+                                                              zFormatStr.TipoDecimales.Basico,
                                                               2,
                                                               True,
                                                               False,
                                                               7,
                                                               zFormatStr.TipoAlineado.Derecha)
             Dim TtPorc As String = zFormatStr.sDecimal(PorcCadena3,
-                                                              zFormatStr.TipoDecimales.Redondo,
+                                                              zFormatStr.TipoDecimales.Basico,
                                                               2,
                                                               True,
                                                               False,

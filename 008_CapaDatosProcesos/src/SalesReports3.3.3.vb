@@ -60,7 +60,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'G'" Then
                 ' Here the bounds are group numbers, yet the empty-list fallback is still a
                 ' terminal condition.
-                Listado = GroupFilterBuilder.GruposLista(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Listado = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If Listado.Trim = "()" Then Listado = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     Filtro = "Tipo = 3 AND FacturacionBloqueada = 'True' AND Num_Habitacion_Hotel <> '' AND" & _

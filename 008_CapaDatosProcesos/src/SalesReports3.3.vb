@@ -103,17 +103,17 @@ Partial Public Class SalesReports3
             Dim totalInvitation As Decimal = Decimal.Zero
 
             For Each row In azbs
-                text1 = CapaUtil.zFormatStr.sDecimal(row.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                text1 = CapaUtil.zFormatStr.sDecimal(row.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 text2 = CapaUtil.zFormatStr.sString(row.Cadena1, descWidth, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                quantityText = CapaUtil.zFormatStr.sDecimal(row.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Decimales, 3, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                amountText = CapaUtil.zFormatStr.sDecimal(row.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Euros, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                quantityText = CapaUtil.zFormatStr.sDecimal(row.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 3, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                amountText = CapaUtil.zFormatStr.sDecimal(row.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 percentText = CapaUtil.zFormatStr.sDecimal(row.Numerico4, CapaUtil.zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 printer.EscribirTexto(text1 & " " & text2 & " " & quantityText & " " & amountText & " " & percentText)
                 ' The label and name fill descWidth+8 characters, and eight spaces follow, so
                 ' Numerico5 starts at column descWidth+16. That is where the amount column starts
                 ' on the line above (6+1+descWidth+1+7+1).
                 text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6107) & aayk & " - " & row.Cadena1, descWidth + 8, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                text2 = CapaUtil.zFormatStr.sDecimal(row.Numerico5, CapaUtil.zFormatStr.TipoDecimales.Euros, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                text2 = CapaUtil.zFormatStr.sDecimal(row.Numerico5, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 printer.EscribirTexto(text1 & "        " & text2)
 
                 ' Totals add the raw decimals, not the rounded printed values.
@@ -127,15 +127,15 @@ Partial Public Class SalesReports3
             ' Total lines use a fixed 25-character label and a left-aligned 10-character value,
             ' independent of the width.
             text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6108), 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            text2 = CapaUtil.zFormatStr.sDecimal(totalQuantity, CapaUtil.zFormatStr.TipoDecimales.Decimales, 3, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            text2 = CapaUtil.zFormatStr.sDecimal(totalQuantity, CapaUtil.zFormatStr.TipoDecimales.Basico, 3, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             printer.EscribirTexto(text1 & text2)
 
             text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6109), 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            text2 = CapaUtil.zFormatStr.sDecimal(totalAmount, CapaUtil.zFormatStr.TipoDecimales.Euros, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            text2 = CapaUtil.zFormatStr.sDecimal(totalAmount, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             printer.EscribirTexto(text1 & text2)
 
             text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6110) & aayk & ": ", 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            text2 = CapaUtil.zFormatStr.sDecimal(totalInvitation, CapaUtil.zFormatStr.TipoDecimales.Euros, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            text2 = CapaUtil.zFormatStr.sDecimal(totalInvitation, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             printer.EscribirTexto(text1 & text2)
 
             printer.EscribirTexto(work.Ralla)
@@ -198,7 +198,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If CStr(ParametroSQL("OpcionListar")) = "'G'" Then
-                Dim terminalFilter As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim terminalFilter As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If terminalFilter.Trim = "()" Then terminalFilter = " (Terminal = 0) "
                 If CStr(ParametroSQL("Turno")) = "'T'" Then
                     filter = "Tipo = 1 AND" & terminalFilter & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")

@@ -40,7 +40,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim SqlTerminalGrupos As String = GroupFilterBuilder.SqlGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim SqlTerminalGrupos As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If SqlTerminalGrupos.Trim = "()" Then SqlTerminalGrupos = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     ParamWhere = "Tipo = 3 AND" & SqlTerminalGrupos & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")
@@ -293,10 +293,10 @@ Partial Public Class SalesReports3
                         ' sample line above. Values wider than a column push later columns to the
                         ' right.
                         ErEscritura = zFormatStr.sString(Dfila.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
-                        ErEscritura1 = zFormatStr.sDecimal(totbase, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        ErEscrituraBase = zFormatStr.sDecimal(totiva, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                        ErescrituraIva = zFormatStr.sDecimal(totveces, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                        Errescrituraveces = zFormatStr.sDecimal(Dfila.Num_Impresiones, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 0, zFormatStr.TipoAlineado.Derecha)
+                        ErEscritura1 = zFormatStr.sDecimal(totbase, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        ErEscrituraBase = zFormatStr.sDecimal(totiva, zFormatStr.TipoDecimales.Basico, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                        ErescrituraIva = zFormatStr.sDecimal(totveces, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                        Errescrituraveces = zFormatStr.sDecimal(Dfila.Num_Impresiones, zFormatStr.TipoDecimales.Basico, 0, True, False, 0, zFormatStr.TipoAlineado.Derecha)
                         Zimpresora.EscribirTexto(ErEscritura & " " & ErEscritura1 & " " & ErEscrituraBase & " " & ErescrituraIva & " " & Errescrituraveces)
                         vtotbase = vtotbase + totbase
                         vtotiva = vtotiva + totiva
@@ -305,9 +305,9 @@ Partial Public Class SalesReports3
                 Next
                 Zimpresora.EscribirTexto(VarTrabajo.Ralla)
                 '611111111111111111 12,240.00 12,240.00 25,680.00 1111
-                ErEscritura = zFormatStr.sDecimal(vtotbase, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                ErEscritura1 = zFormatStr.sDecimal(vtotiva, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                ErEscrituraBase = zFormatStr.sDecimal(vtotveces, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                ErEscritura = zFormatStr.sDecimal(vtotbase, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                ErEscritura1 = zFormatStr.sDecimal(vtotiva, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                ErEscrituraBase = zFormatStr.sDecimal(vtotveces, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 
                 Zimpresora.EscribirTexto("TOTAL     " & ErEscritura & " " & ErEscritura1 & " " & ErEscrituraBase)
 
@@ -339,10 +339,10 @@ Partial Public Class SalesReports3
                         totiva = Dfila.Importe_IVA1 + Dfila.Importe_IVA2 + Dfila.Importe_IVA3 + Dfila.Importe_IVA4 + Dfila.Importe_IVA5
                         totveces = totbase + totiva
                         ErEscritura = zFormatStr.sString(Dfila.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
-                        ErEscritura1 = zFormatStr.sDecimal(totbase, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        ErEscrituraBase = zFormatStr.sDecimal(totiva, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                        ErescrituraIva = zFormatStr.sDecimal(totveces, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                        Errescrituraveces = zFormatStr.sDecimal(Dfila.Num_Impresiones, zFormatStr.TipoDecimales.Ninguno, 0, True, False, 0, zFormatStr.TipoAlineado.Derecha)
+                        ErEscritura1 = zFormatStr.sDecimal(totbase, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        ErEscrituraBase = zFormatStr.sDecimal(totiva, zFormatStr.TipoDecimales.Basico, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                        ErescrituraIva = zFormatStr.sDecimal(totveces, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                        Errescrituraveces = zFormatStr.sDecimal(Dfila.Num_Impresiones, zFormatStr.TipoDecimales.Basico, 0, True, False, 0, zFormatStr.TipoAlineado.Derecha)
                         Zimpresora.EscribirTexto(ErEscritura & " " & ErEscritura1 & " " & ErEscrituraBase & " " & ErescrituraIva & " " & Errescrituraveces)
                         vtotbase = vtotbase + totbase
                         vtotiva = vtotiva + totiva
@@ -351,9 +351,9 @@ Partial Public Class SalesReports3
                 Next
                 Zimpresora.EscribirTexto(VarTrabajo.Ralla)
                 '611111111111111111 12,240.00 12,240.00 25,680.00 1111
-                ErEscritura = zFormatStr.sDecimal(vtotbase, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                ErEscritura1 = zFormatStr.sDecimal(vtotiva, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                ErEscrituraBase = zFormatStr.sDecimal(vtotveces, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                ErEscritura = zFormatStr.sDecimal(vtotbase, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                ErEscritura1 = zFormatStr.sDecimal(vtotiva, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                ErEscrituraBase = zFormatStr.sDecimal(vtotveces, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 
                 Zimpresora.EscribirTexto(Traduc(3777).ToUpper & "     " & ErEscritura & " " & ErEscritura1 & " " & ErEscrituraBase)
                 Zimpresora.EscribirTexto(VarTrabajo.Ralla)
@@ -369,9 +369,9 @@ Partial Public Class SalesReports3
                     ' current terminal are printed here. The columns are rate, base and tax
                     ' amount.
                     If Difilas.Terminal = ListaTerminales(j) Then
-                        ErEscritura = zFormatStr.sDecimal(Difilas.Numerico1, zFormatStr.TipoDecimales.Decimal5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                        ErEscritura1 = zFormatStr.sDecimal(Difilas.Numerico2, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                        ErEscrituraBase = zFormatStr.sDecimal(Difilas.Numerico3, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        ErEscritura = zFormatStr.sDecimal(Difilas.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+                        ErEscritura1 = zFormatStr.sDecimal(Difilas.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        ErEscrituraBase = zFormatStr.sDecimal(Difilas.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Zimpresora.EscribirTexto(ErEscritura & "    " & ErEscritura1 & "     " & ErEscrituraBase)
                     End If
                 Next
@@ -422,7 +422,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim SqlTerminalGrupos As String = GroupFilterBuilder.SqlGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim SqlTerminalGrupos As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If SqlTerminalGrupos.Trim = "()" Then SqlTerminalGrupos = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     ParamWhere = "Tipo <> 3 AND" & SqlTerminalGrupos & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal") & _

@@ -116,9 +116,9 @@ Partial Public Class SalesReports3
                     If varCodigoCliente <> 0 Then
                         'imprimimos el ultimo subtotal
                         pImpreso.EscribirTexto(" ")
-                        StrImporteDocumentoCliente = sDecimal(ImporteSubTotalDocumentoCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                        StrImporteDocumentoPagadoCliente = sDecimal(ImporteSubTotalDocumentoPagadoCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                        StrImporteDocumentoPendienteCliente = sDecimal(ImporteSubTotalDocumentoPendienteCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                        StrImporteDocumentoCliente = sDecimal(ImporteSubTotalDocumentoCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                        StrImporteDocumentoPagadoCliente = sDecimal(ImporteSubTotalDocumentoPagadoCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                        StrImporteDocumentoPendienteCliente = sDecimal(ImporteSubTotalDocumentoPendienteCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                         ImporteTotalGeneralDocumento = ImporteTotalGeneralDocumento + ImporteSubTotalDocumentoCliente
                         ImporteTotalGeneralDocumentoPagado = ImporteTotalGeneralDocumentoPagado + ImporteSubTotalDocumentoPagadoCliente
@@ -160,10 +160,10 @@ Partial Public Class SalesReports3
                 ' StrFecha holds the document number here, padded to 18 columns, and StrNumerodoc
                 ' holds the date, 10 columns. The printed order is number then date.
                 StrFecha = sString(Drow.Numero_Documento, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                StrNumerodoc = sFecha(Drow.Fecha, CapaUtil.zFormatStr.TipoFecha.Corta, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                StrImporteDocumentoCliente = sDecimal(ImporteDocumentoCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrImporteDocumentoPagadoCliente = sDecimal(ImporteDocumentoPagadoCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrImporteDocumentoPendienteCliente = sDecimal(ImporteDocumentoPendienteCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrNumerodoc = sFecha(Drow.Fecha, CapaUtil.zFormatStr.TipoFecha.SoloFecha, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                StrImporteDocumentoCliente = sDecimal(ImporteDocumentoCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrImporteDocumentoPagadoCliente = sDecimal(ImporteDocumentoPagadoCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrImporteDocumentoPendienteCliente = sDecimal(ImporteDocumentoPendienteCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 pImpreso.EscribirTexto(StrFecha & " " & StrNumerodoc & " " & StrImporteDocumentoCliente & " " & StrImporteDocumentoPagadoCliente & " " & StrImporteDocumentoPendienteCliente)
 
                 ImporteSubTotalDocumentoCliente = ImporteSubTotalDocumentoCliente + ImporteDocumentoCliente
@@ -177,9 +177,9 @@ Partial Public Class SalesReports3
             If varCodigoCliente <> 0 Then
                 'imprimimos el ultimo subtotal
                 pImpreso.EscribirTexto(" ")
-                StrImporteDocumentoCliente = sDecimal(ImporteSubTotalDocumentoCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrImporteDocumentoPagadoCliente = sDecimal(ImporteSubTotalDocumentoPagadoCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrImporteDocumentoPendienteCliente = sDecimal(ImporteSubTotalDocumentoPendienteCliente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrImporteDocumentoCliente = sDecimal(ImporteSubTotalDocumentoCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrImporteDocumentoPagadoCliente = sDecimal(ImporteSubTotalDocumentoPagadoCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrImporteDocumentoPendienteCliente = sDecimal(ImporteSubTotalDocumentoPendienteCliente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 ImporteTotalGeneralDocumento = ImporteTotalGeneralDocumento + ImporteSubTotalDocumentoCliente
                 ImporteTotalGeneralDocumentoPagado = ImporteTotalGeneralDocumentoPagado + ImporteSubTotalDocumentoPagadoCliente
@@ -198,9 +198,9 @@ Partial Public Class SalesReports3
             ' The grand total block depends only on the document total. A run whose documents net
             ' to 0 prints no grand totals, even if paid amounts exist.
             If ImporteTotalGeneralDocumento <> 0 Then
-                StrImporteDocumentoCliente = sDecimal(ImporteTotalGeneralDocumento, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrImporteDocumentoPagadoCliente = sDecimal(ImporteTotalGeneralDocumentoPagado, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrImporteDocumentoPendienteCliente = sDecimal(ImporteTotalGeneralDocumentoPendiente, CapaUtil.zFormatStr.TipoDecimales.DecimalMoneda, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrImporteDocumentoCliente = sDecimal(ImporteTotalGeneralDocumento, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrImporteDocumentoPagadoCliente = sDecimal(ImporteTotalGeneralDocumentoPagado, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrImporteDocumentoPendienteCliente = sDecimal(ImporteTotalGeneralDocumentoPendiente, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 StrTit1 = sString("TOTAL GENERAL DOCUMENTOS", 26, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 StrTit2 = sString("TOTAL GENERAL PAGADO", 26, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
@@ -271,7 +271,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'G'" Then
 
-                mStrNumerosTerm = GroupFilterBuilder.GetGroupFilter(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                mStrNumerosTerm = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
                 ' Same guard as above for the group filter.
                 If mStrNumerosTerm.Trim = "()" Then mStrNumerosTerm = " (Terminal = 0) "

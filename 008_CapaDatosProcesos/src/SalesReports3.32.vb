@@ -72,7 +72,7 @@ Partial Public Class SalesReports3
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
                 Dim mTerminales As String
-                mTerminales = GroupFilterBuilder.mClTerminalesGrupo(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                mTerminales = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 If mTerminales.Trim = "()" Then
                     mTerminales = " (Documentos_Lineas.Terminal = 0) "
                 End If
@@ -509,8 +509,8 @@ Partial Public Class SalesReports3
                     ' Numerico1 totals go to the 9-wide three-decimal column and Numerico2 totals
                     ' to the 10-wide currency column; the grand totals below keep the same
                     ' pairing.
-                    cadUnidades = zFormatStr.sDecimal(TotImpDep, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                    cadImporte = zFormatStr.sDecimal(TotalUnidades, zFormatStr.TipoDecimales.PesosConDecimales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                    cadUnidades = zFormatStr.sDecimal(TotImpDep, zFormatStr.TipoDecimales.Basico, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                    cadImporte = zFormatStr.sDecimal(TotalUnidades, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     kzPrinter.EscribirTexto(cadNumerica & " " & cadUnidades & " " & cadImporte)
                     TotImpDep = 0
                     TotalUnidades = 0
@@ -532,8 +532,8 @@ Partial Public Class SalesReports3
             'Imprimir último departamento
             If CodDepTemp > 0 Then
                 cadNumerica = zFormatStr.sString(cadCodigoDepartamento, mAnch2, zFormatStr.TipoAlineado.Izquierda)
-                cadUnidades = zFormatStr.sDecimal(TotImpDep, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                cadImporte = zFormatStr.sDecimal(TotalUnidades, zFormatStr.TipoDecimales.PesosConDecimales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                cadUnidades = zFormatStr.sDecimal(TotImpDep, zFormatStr.TipoDecimales.Basico, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                cadImporte = zFormatStr.sDecimal(TotalUnidades, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 kzPrinter.EscribirTexto(cadNumerica & " " & cadUnidades & " " & cadImporte)
             End If
 
@@ -542,11 +542,11 @@ Partial Public Class SalesReports3
             ' Label 20 wide, one space and an 11-wide amount give 32 characters, within the 56
             ' minimum.
             cadNumerica = zFormatStr.sString(Traducs.Traducs.Traduc(7084), 20, zFormatStr.TipoAlineado.Izquierda)
-            cadImporte = zFormatStr.sDecimal(TotImporte, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            cadImporte = zFormatStr.sDecimal(TotImporte, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             kzPrinter.EscribirTexto(cadNumerica & " " & cadImporte)
 
             cadNumerica = zFormatStr.sString(Traducs.Traducs.Traduc(5888), 20, zFormatStr.TipoAlineado.Izquierda)
-            cadImporte = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.PesosConDecimales, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            cadImporte = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             kzPrinter.EscribirTexto(cadNumerica & " " & cadImporte)
 
             kzPrinter.EscribirTexto(Var.Ralla)

@@ -107,18 +107,18 @@ Partial Public Class SalesReports3
             ' Documents are printed in ascending discount-percentage order.
             For Each dr In azfy.Select("", "Dto_Pct")
                 Linea = zFormatStr.sString(dr.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
-                LineaTotal = zFormatStr.sDecimal(dr.Total_Lineas, zFormatStr.TipoDecimales.TotalLineas, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                LineaTotal = zFormatStr.sDecimal(dr.Total_Lineas, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
                 ' In general-discount mode the surcharge and discount columns show percentages,
                 ' while the running sums below always add amounts.
                 If InformeDtogeneral.Activo = True Then
-                    LineaRecargo = zFormatStr.sDecimal(dr.Recargo_Pct, zFormatStr.TipoDecimales.TotalLineas, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                    LineaDto = zFormatStr.sDecimal(dr.Dto_Pct, zFormatStr.TipoDecimales.TotalLineas, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    LineaRecargo = zFormatStr.sDecimal(dr.Recargo_Pct, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    LineaDto = zFormatStr.sDecimal(dr.Dto_Pct, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
                 Else
-                    LineaRecargo = zFormatStr.sDecimal(dr.Recargo_Importe, zFormatStr.TipoDecimales.PVP, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                    LineaDto = zFormatStr.sDecimal(dr.Dto_Importe, zFormatStr.TipoDecimales.PVP, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    LineaRecargo = zFormatStr.sDecimal(dr.Recargo_Importe, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                    LineaDto = zFormatStr.sDecimal(dr.Dto_Importe, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
 
                 End If
-                LineaTotalDoc = zFormatStr.sDecimal(dr.Total_Documento, zFormatStr.TipoDecimales.PVP, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                LineaTotalDoc = zFormatStr.sDecimal(dr.Total_Documento, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
                 SumRecargos = SumRecargos + dr.Recargo_Importe
                 SumDtos = SumDtos + dr.Dto_Importe
                 SumTotales = SumTotales + dr.Total_Lineas
@@ -136,10 +136,10 @@ Partial Public Class SalesReports3
             ' These strings are reused with different meanings. Linea is summed surcharges,
             ' LineaTotal is summed discounts, LineaRecargo is summed line totals and LineaDto is
             ' summed document totals. The totals rows below depend on this mapping.
-            Linea = zFormatStr.sDecimal(SumRecargos, zFormatStr.TipoDecimales.PVP, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-            LineaTotal = zFormatStr.sDecimal(SumDtos, zFormatStr.TipoDecimales.PVP, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-            LineaRecargo = zFormatStr.sDecimal(SumTotales, zFormatStr.TipoDecimales.PVP, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-            LineaDto = zFormatStr.sDecimal(SumTotalesdoc, zFormatStr.TipoDecimales.PVP, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+            Linea = zFormatStr.sDecimal(SumRecargos, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+            LineaTotal = zFormatStr.sDecimal(SumDtos, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+            LineaRecargo = zFormatStr.sDecimal(SumTotales, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+            LineaDto = zFormatStr.sDecimal(SumTotalesdoc, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
             ' Percentages cannot be summed, so this mode prints only the line and document totals.
             If InformeDtogeneral.Activo = True Then
                 Impresion.EscribirTexto("TOTAL         " & LineaRecargo & "                 " & LineaDto)
@@ -227,7 +227,7 @@ Partial Public Class SalesReports3
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
 
-                Dim mstrGrupo As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim mstrGrupo As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 ' Same fallback as the terminal list: an empty group expansion becomes a
                 ' terminal-0 condition.
                 If mstrGrupo.Trim = "()" Then mstrGrupo = " (Documentos_Lineas.Terminal = 0) "

@@ -128,13 +128,13 @@ Partial Public Class SalesReports3
 
         impresion.EscribirTexto(Cad)
 
-        NumUnidades = sDecimal(dr.Numerico5, TipoDecimales.Unidades, 2, True, False, 7, TipoAlineado.Derecha)
+        NumUnidades = sDecimal(dr.Numerico5, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
 
-        ImporteSinIvaSinRecDto = sDecimal(dr.Numerico2, TipoDecimales.Importe, 2, True, False, 9, TipoAlineado.Derecha)
+        ImporteSinIvaSinRecDto = sDecimal(dr.Numerico2, TipoDecimales.Basico, 2, True, False, 9, TipoAlineado.Derecha)
 
-        ImporteSinIvaConRecDto = sDecimal(dr.Numerico3, TipoDecimales.Importe, 2, True, False, 8, TipoAlineado.Derecha)
+        ImporteSinIvaConRecDto = sDecimal(dr.Numerico3, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
 
-        ImporteConIvaConRecDto = sDecimal(dr.Numerico4, TipoDecimales.Importe, 2, True, False, 9, TipoAlineado.Derecha)
+        ImporteConIvaConRecDto = sDecimal(dr.Numerico4, TipoDecimales.Basico, 2, True, False, 9, TipoAlineado.Derecha)
 
         impresion.EscribirTexto(NumUnidades & " " & ImporteSinIvaSinRecDto & " " & ImporteSinIvaConRecDto & " " & ImporteConIvaConRecDto)
 
@@ -152,24 +152,24 @@ Partial Public Class SalesReports3
       ' Each total line is a label padded to 20 characters, a space and an 11-character
       ' right-aligned value, 32 characters in all.
       Cad = sString(Traduc(7084), 20, TipoAlineado.Izquierda)
-      ' The first total sums Numerico5, the units column. That is why it uses the Unidades format
+      ' The first total sums Numerico5, the units column. That is why it prints
       ' with 3 decimals, unlike the three amount totals.
-      NumUnidades = sDecimal(ImporteSinIvaSinRecDtoTotal, TipoDecimales.Unidades, 3, True, False, 11, TipoAlineado.Derecha)
+      NumUnidades = sDecimal(ImporteSinIvaSinRecDtoTotal, TipoDecimales.Basico, 3, True, False, 11, TipoAlineado.Derecha)
 
       impresion.EscribirTexto(Cad & " " & NumUnidades)
 
       Cad = sString(Traduc(5888), 20, TipoAlineado.Izquierda)
-      NumUnidades = sDecimal(ImporteSinIvaConRecDtoTotal, TipoDecimales.Importe, 2, True, False, 11, TipoAlineado.Derecha)
+      NumUnidades = sDecimal(ImporteSinIvaConRecDtoTotal, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
 
       impresion.EscribirTexto(Cad & " " & NumUnidades)
 
       Cad = sString(Traduc(7098), 20, TipoAlineado.Izquierda)
-      NumUnidades = sDecimal(ImporteConIvaSinRecDtoTotal, TipoDecimales.Importe, 2, True, False, 11, TipoAlineado.Derecha)
+      NumUnidades = sDecimal(ImporteConIvaSinRecDtoTotal, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
 
       impresion.EscribirTexto(Cad & " " & NumUnidades)
 
       Cad = sString(Traduc(1384), 20, TipoAlineado.Izquierda)
-      NumUnidades = sDecimal(ImporteConIvaConRecDtoTotal, TipoDecimales.Importe, 2, True, False, 11, TipoAlineado.Derecha)
+      NumUnidades = sDecimal(ImporteConIvaConRecDtoTotal, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
 
       impresion.EscribirTexto(Cad & " " & NumUnidades)
 

@@ -132,7 +132,7 @@ Partial Public Class SalesReports3
                 If tunid5Tmp = 0 Then
                     impresion.EscribirTexto(vt.Ralla)
                     linea = zFormatStr.sDecimal(rowD.Numerico5, 0, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
-                    linea &= " " & DepartmentLookup.aied(rowD.Numerico5, True)
+                    linea &= " " & DepartmentLookup.ObtenerDescripcion(rowD.Numerico5, True)
                     impresion.EscribirTexto(linea)
                     impresion.EscribirTexto(lineadescip & "    " & Traducs.Traducs.Traduc(3529).ToUpper & "  " & Traducs.Traducs.Traduc(3370).ToUpper & "    " & Traducs.Traducs.Traduc(5991))
                     impresion.EscribirTexto(vt.Ralla)
@@ -157,7 +157,7 @@ Partial Public Class SalesReports3
                     impresion.EscribirTexto(vt.Ralla)
 
                     linea = zFormatStr.sDecimal(rowD.Numerico5, 0, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
-                    linea &= " " & DepartmentLookup.aied(rowD.Numerico5, True)
+                    linea &= " " & DepartmentLookup.ObtenerDescripcion(rowD.Numerico5, True)
                     impresion.EscribirTexto(linea)
                     impresion.EscribirTexto(lineadescip & "    " & Traducs.Traducs.Traduc(3529).ToUpper & "  " & Traducs.Traducs.Traduc(3370).ToUpper & "    " & Traducs.Traducs.Traduc(5991))
                     impresion.EscribirTexto(vt.Ralla)
@@ -277,7 +277,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'G'" Then
 
                 ' The same fallback applies to the group terminal list.
-                Dim paramG As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim paramG As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If paramG.Trim = "()" Then
                     paramG = " (Terminal = 0) "
                 End If

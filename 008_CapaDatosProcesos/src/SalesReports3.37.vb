@@ -130,8 +130,8 @@ Partial Public Class SalesReports3
                         ' decimals, and a 7-wide amount with 2 decimals, separated by single
                         ' spaces: 34 characters in all.
                         a_imprimir = zFormatStr.sString("   TOTAL", 18, zFormatStr.TipoAlineado.Izquierda)
-                        sCantidad = zFormatStr.sDecimal(UnidadesTotal, zFormatStr.TipoDecimales.Variables, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        sImpte = zFormatStr.sDecimal(ImporteTotal, zFormatStr.TipoDecimales.Fijos, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        sCantidad = zFormatStr.sDecimal(UnidadesTotal, zFormatStr.TipoDecimales.Basico, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        sImpte = zFormatStr.sDecimal(ImporteTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
 
                         iRep.EscribirTexto(a_imprimir + " " + sCantidad + " " + sImpte)
 
@@ -152,8 +152,8 @@ Partial Public Class SalesReports3
                 End If
 
                 a_imprimir = zFormatStr.sString("   " & rwd.Cadena2, 18, zFormatStr.TipoAlineado.Izquierda)
-                sCantidad = zFormatStr.sDecimal(rwd.Numerico1, zFormatStr.TipoDecimales.Variables, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                sImpte = zFormatStr.sDecimal(rwd.Numerico2, zFormatStr.TipoDecimales.Fijos, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                sCantidad = zFormatStr.sDecimal(rwd.Numerico1, zFormatStr.TipoDecimales.Basico, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                sImpte = zFormatStr.sDecimal(rwd.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
 
                 iRep.EscribirTexto(a_imprimir + " " + sCantidad + " " + sImpte)
 
@@ -173,8 +173,8 @@ Partial Public Class SalesReports3
 
                 iRep.EscribirTexto(varP.Ralla)
                 a_imprimir = zFormatStr.sString("   TOTAL", 18, zFormatStr.TipoAlineado.Izquierda)
-                sCantidad = zFormatStr.sDecimal(UnidadesTotal, zFormatStr.TipoDecimales.Variables, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                sImpte = zFormatStr.sDecimal(ImporteTotal, zFormatStr.TipoDecimales.Fijos, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                sCantidad = zFormatStr.sDecimal(UnidadesTotal, zFormatStr.TipoDecimales.Basico, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                sImpte = zFormatStr.sDecimal(ImporteTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
 
                 iRep.EscribirTexto(a_imprimir + " " + sCantidad + " " + sImpte)
 
@@ -259,7 +259,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'G'" Then
 
                 Dim RgoTerm As String = ""
-                RgoTerm = GroupFilterBuilder.FiltroGrupo(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                RgoTerm = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If RgoTerm.Trim = "()" Then RgoTerm = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     CadenaWhere = "Tipo <> 4 AND" & RgoTerm & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal") & " AND Salon >= " & ParametroSQL("SalonInicial") & " AND Salon <= " & ParametroSQL("SalonFinal")

@@ -269,7 +269,7 @@ Public Class SalesReports3
             If ParametroSQL("OpcionListar") = "'G'" Then
                 Dim Listado_Terminales As String
 
-                Listado_Terminales = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Listado_Terminales = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If Listado_Terminales.Trim = "()" Then
                     Listado_Terminales = " (Terminal = 0) "
                 End If
@@ -365,7 +365,7 @@ Public Class SalesReports3
                             aa_TerAnt = LocalNameResolver.aipq(aa_TotAnt)
                         End If
                         If ParametroSQL("OpcionListar") = "'G'" Then
-                            aa_TerAnt = GroupFilterBuilder.agzf(aa_TotAnt)
+                            aa_TerAnt = GroupFilterBuilder.DescripcionGrupo(aa_TotAnt)
                         End If
                         ' DayOfWeek counts Sunday as 0, so it is mapped by hand to Monday = 1
                         ' through Sunday = 7. For example, a Sunday stores 7, not 0.
@@ -434,7 +434,7 @@ Public Class SalesReports3
                         aa_TerAnt = LocalNameResolver.aipq(aa_TotAnt)
                     End If
                     If ParametroSQL("OpcionListar") = "'G'" Then
-                        aa_TerAnt = GroupFilterBuilder.agzf(aa_TotAnt)
+                        aa_TerAnt = GroupFilterBuilder.DescripcionGrupo(aa_TotAnt)
                     End If
                     If aa_DiaAnt.DayOfWeek = DayOfWeek.Monday Then
                         aa_DiaSemana = 1

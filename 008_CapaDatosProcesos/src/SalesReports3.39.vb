@@ -138,9 +138,9 @@ Partial Class SalesReports3
                     If TerminalAnterior > 0 Then
                         I.EscribirTexto(Vt.Ralla)
                         StTerminal = zFormatStr.sString("TOTAL", 20, zFormatStr.TipoAlineado.Izquierda)
-                        StOperador = zFormatStr.sDecimal(TotalTicket, zFormatStr.TipoDecimales.TipoEntero, , , , , zFormatStr.TipoAlineado.Derecha)
+                        StOperador = zFormatStr.sDecimal(TotalTicket, zFormatStr.TipoDecimales.Basico, , , , , zFormatStr.TipoAlineado.Derecha)
                         ' Amounts print with two decimals and ticket counts as whole numbers.
-                        StNumEst = zFormatStr.sDecimal(TotalTotal, zFormatStr.TipoDecimales.OchoDecimales, 2, , , , zFormatStr.TipoAlineado.Derecha)
+                        StNumEst = zFormatStr.sDecimal(TotalTotal, zFormatStr.TipoDecimales.Basico, 2, , , , zFormatStr.TipoAlineado.Derecha)
                         I.EscribirTexto(StTerminal & " " & StOperador & " " & StNumEst)
                     End If
                     If ParametroSQL("OpcionListar") = "'T'" Then
@@ -151,7 +151,7 @@ Partial Class SalesReports3
                     End If
 
                     If ParametroSQL("OpcionListar") = "'G'" Then
-                        StDescripcion = GroupFilterBuilder.Grupos_NumeroYestado(R.NumericoInt5)
+                        StDescripcion = GroupFilterBuilder.DescripcionGrupo(R.NumericoInt5)
                     End If
                     StTerminal = zFormatStr.sString(StDescripcion, 40, zFormatStr.TipoAlineado.Izquierda)
                     I.EscribirTexto(Vt.Ralla)
@@ -162,7 +162,7 @@ Partial Class SalesReports3
                     TotalTotal = 0
                 End If
                 If R.Fecha <> FechaAnterior Then
-                    StTerminal = zFormatStr.sFecha(R.Fecha, zFormatStr.TipoFecha.dd_MM_yyyy)
+                    StTerminal = zFormatStr.sFecha(R.Fecha, zFormatStr.TipoFecha.SoloFecha)
 
                     ' The weekday arrays are never reset when the key changes, so they add up
                     ' every listed terminal, local or group. A weekday label is stored only once a
@@ -212,8 +212,8 @@ Partial Class SalesReports3
 
 
                     StOperador = zFormatStr.sString(Operador, 9, zFormatStr.TipoAlineado.Izquierda)
-                    StNumEst = zFormatStr.sDecimal(R.NumericoInt1, zFormatStr.TipoDecimales.TipoEntero, , , , , zFormatStr.TipoAlineado.Derecha)
-                    Dim StMoney As String = zFormatStr.sDecimal(R.Numerico1, zFormatStr.TipoDecimales.OchoDecimales, 2, , , , zFormatStr.TipoAlineado.Derecha)
+                    StNumEst = zFormatStr.sDecimal(R.NumericoInt1, zFormatStr.TipoDecimales.Basico, , , , , zFormatStr.TipoAlineado.Derecha)
+                    Dim StMoney As String = zFormatStr.sDecimal(R.Numerico1, zFormatStr.TipoDecimales.Basico, 2, , , , zFormatStr.TipoAlineado.Derecha)
                     I.EscribirTexto(StTerminal & " " & StOperador & " " & StNumEst & " " & StMoney)
                     TotalTicket += R.NumericoInt1
                     TotalTotal += R.Numerico1
@@ -226,8 +226,8 @@ Partial Class SalesReports3
             If TerminalAnterior > 0 Then
                 I.EscribirTexto(Vt.Ralla)
                 StTerminal = zFormatStr.sString(Traduc(3777), 20, zFormatStr.TipoAlineado.Izquierda)
-                StOperador = zFormatStr.sDecimal(TotalTicket, zFormatStr.TipoDecimales.TipoEntero, , , , , zFormatStr.TipoAlineado.Derecha)
-                StNumEst = zFormatStr.sDecimal(TotalTotal, zFormatStr.TipoDecimales.OchoDecimales, 2, , , , zFormatStr.TipoAlineado.Derecha)
+                StOperador = zFormatStr.sDecimal(TotalTicket, zFormatStr.TipoDecimales.Basico, , , , , zFormatStr.TipoAlineado.Derecha)
+                StNumEst = zFormatStr.sDecimal(TotalTotal, zFormatStr.TipoDecimales.Basico, 2, , , , zFormatStr.TipoAlineado.Derecha)
                 I.EscribirTexto(StTerminal & " " & StOperador & " " & StNumEst)
 
             End If
@@ -239,9 +239,9 @@ Partial Class SalesReports3
                 ' Monday to Wednesday prints three lines.
                 If oOperador(Ind) IsNot Nothing AndAlso oOperador(Ind).Trim <> "" Then
                     StTerminal = zFormatStr.sString(oOperador(Ind), 14, zFormatStr.TipoAlineado.Izquierda)
-                    StOperador = zFormatStr.sDecimal(oTicket(Ind), zFormatStr.TipoDecimales.TipoEntero, , , , , zFormatStr.TipoAlineado.Derecha)
+                    StOperador = zFormatStr.sDecimal(oTicket(Ind), zFormatStr.TipoDecimales.Basico, , , , , zFormatStr.TipoAlineado.Derecha)
 
-                    StNumEst = zFormatStr.sDecimal(oTotal(Ind), zFormatStr.TipoDecimales.OchoDecimales, 2, , , , zFormatStr.TipoAlineado.Derecha)
+                    StNumEst = zFormatStr.sDecimal(oTotal(Ind), zFormatStr.TipoDecimales.Basico, 2, , , , zFormatStr.TipoAlineado.Derecha)
                     I.EscribirTexto(Traduc(3777) & " " & StTerminal & " " & StOperador & " " & StNumEst)
                 End If
 
@@ -296,7 +296,7 @@ Partial Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim StWh As String = GroupFilterBuilder.Grupos_DtTerminalesSelect(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim StWh As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If StWh.Trim = "()" Then StWh = " (Terminal = 0) "
 
                 If ParametroSQL("Turno") = "'T'" Then

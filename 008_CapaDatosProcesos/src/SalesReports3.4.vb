@@ -274,7 +274,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim FiltroGrupo As String = GroupFilterBuilder.FiltroTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
+                Dim FiltroGrupo As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
 
                 ' Same empty-group replacement as for locales.
                 If FiltroGrupo.Trim = "()" Then

@@ -120,11 +120,11 @@ Partial Public Class SalesReports3
             ' Rows are taken in Fecha order, so date headings come out chronologically.
             For Each fila In azgq.Select("", "Fecha")
                 If fila.Fecha <> fechaAnt Then
-                    datosEscribir = sFecha(fila.Fecha, TipoFecha.FechaCortaCalendario)
+                    datosEscribir = sFecha(fila.Fecha, TipoFecha.SoloFecha)
                     impresora.EscribirTexto("**" & datosEscribir & "**")
                 End If
                 If fila.Numerico1 <> 0 Then
-                    datosEscribir = sDecimal(fila.Numerico1, TipoDecimales.Cantidades, 2)
+                    datosEscribir = sDecimal(fila.Numerico1, TipoDecimales.Basico, 2)
                     sDato = sString(Traduc(6768), 22, TipoAlineado.Izquierda)
                     impresora.EscribirTexto(sDato & datosEscribir)
                     sTotal = sTotal + fila.Numerico1
@@ -133,7 +133,7 @@ Partial Public Class SalesReports3
                 End If
 
                 If fila.Numerico2 <> 0 Then
-                    datosEscribir = sDecimal(fila.Numerico2, TipoDecimales.Cantidades, 2)
+                    datosEscribir = sDecimal(fila.Numerico2, TipoDecimales.Basico, 2)
                     ' When azgr is set, the label is fixed text and is not translated.
                     If azgr Then
                         sDato = sString("TICKETS MESAS (Incluye FM)", 22, TipoAlineado.Izquierda)
@@ -146,7 +146,7 @@ Partial Public Class SalesReports3
                     sTotalDos += fila.Numerico2
                 End If
                 If fila.Numerico4 <> 0 Then
-                    datosEscribir = sDecimal(fila.Numerico4, TipoDecimales.Cantidades, 2)
+                    datosEscribir = sDecimal(fila.Numerico4, TipoDecimales.Basico, 2)
                     sDato = sString(Traduc(6838), 22, TipoAlineado.Izquierda)
                     impresora.EscribirTexto(sDato & datosEscribir)
                     sTotal = sTotal + fila.Numerico4
@@ -155,7 +155,7 @@ Partial Public Class SalesReports3
                 End If
 
                 If fila.Numerico5 <> 0 Then
-                    datosEscribir = sDecimal(fila.Numerico5, TipoDecimales.Cantidades, 2)
+                    datosEscribir = sDecimal(fila.Numerico5, TipoDecimales.Basico, 2)
                     sDato = sString(Traduc(6839), 22, TipoAlineado.Izquierda)
                     impresora.EscribirTexto(sDato & datosEscribir)
                     sTotal = sTotal + fila.Numerico5
@@ -164,7 +164,7 @@ Partial Public Class SalesReports3
                 End If
 
                 If fila.Numerico6 <> 0 Then
-                    datosEscribir = sDecimal(fila.Numerico6, TipoDecimales.Cantidades, 2)
+                    datosEscribir = sDecimal(fila.Numerico6, TipoDecimales.Basico, 2)
                     sDato = sString(Traduc(13050), 22, TipoAlineado.Izquierda)
                     impresora.EscribirTexto(sDato & datosEscribir)
                     sTotal = sTotal + fila.Numerico6
@@ -175,7 +175,7 @@ Partial Public Class SalesReports3
                 ' Numerico3 enters the grand total only when HayAlbaranes is set, so sTotal always
                 ' equals the sum of the printed lines.
                 If HayAlbaranes AndAlso fila.Numerico3 <> 0 Then
-                    datosEscribir = sDecimal(fila.Numerico3, TipoDecimales.Cantidades, 2)
+                    datosEscribir = sDecimal(fila.Numerico3, TipoDecimales.Basico, 2)
                     sDato = sString(Traduc(6435), 22, TipoAlineado.Izquierda)
                     impresora.EscribirTexto(sDato & datosEscribir)
                     sTotal = sTotal + fila.Numerico3
@@ -187,7 +187,7 @@ Partial Public Class SalesReports3
                 ' date. For example, 10.00 and 5.00 print 15.00, while a single type prints no
                 ' subtotal.
                 If hayDosTipos > 1 Then
-                    datosEscribir = sDecimal(sTotalDos, TipoDecimales.Cantidades, 2)
+                    datosEscribir = sDecimal(sTotalDos, TipoDecimales.Basico, 2)
                     sDato = sString(Traduc(3777).ToUpper(), 22, TipoAlineado.Izquierda)
                     impresora.EscribirTexto(sDato & datosEscribir)
                 End If
@@ -213,42 +213,42 @@ Partial Public Class SalesReports3
             '                           Total I.V.A...........  12,34
             If sBase1 <> 0 Then
                 datosEscribir = sString(Traduc(6448), 22, TipoAlineado.Izquierda)
-                sDato = sDecimal(sBase1, TipoDecimales.Cantidades, 2)
+                sDato = sDecimal(sBase1, TipoDecimales.Basico, 2)
                 impresora.EscribirTexto(datosEscribir & " " & sDato)
             End If
 
             If sBase2 <> 0 Then
                 datosEscribir = sString(Traduc(6452), 22, TipoAlineado.Izquierda)
-                sDato = sDecimal(sBase2, TipoDecimales.Cantidades, 2)
+                sDato = sDecimal(sBase2, TipoDecimales.Basico, 2)
                 impresora.EscribirTexto(datosEscribir & " " & sDato)
             End If
 
             If sBase4 <> 0 Then
                 datosEscribir = sString(Traduc(6458), 22, TipoAlineado.Izquierda)
-                sDato = sDecimal(sBase4, TipoDecimales.Cantidades, 2)
+                sDato = sDecimal(sBase4, TipoDecimales.Basico, 2)
                 impresora.EscribirTexto(datosEscribir & " " & sDato)
             End If
 
             If sCuota5 <> 0 Then
                 datosEscribir = sString(Traduc(13051), 22, TipoAlineado.Izquierda)
-                sDato = sDecimal(sCuota5, TipoDecimales.Cantidades, 2)
+                sDato = sDecimal(sCuota5, TipoDecimales.Basico, 2)
                 impresora.EscribirTexto(datosEscribir & " " & sDato)
             End If
 
             If sRe6 <> 0 Then
                 datosEscribir = sString(Traduc(13052), 22, TipoAlineado.Izquierda)
-                sDato = sDecimal(sRe6, TipoDecimales.Cantidades, 2)
+                sDato = sDecimal(sRe6, TipoDecimales.Basico, 2)
                 impresora.EscribirTexto(datosEscribir & " " & sDato)
             End If
 
             If HayAlbaranes AndAlso sIva3 <> 0 Then
                 datosEscribir = sString(Traduc(6463), 22, TipoAlineado.Izquierda)
-                sDato = sDecimal(sIva3, TipoDecimales.Cantidades, 2)
+                sDato = sDecimal(sIva3, TipoDecimales.Basico, 2)
                 impresora.EscribirTexto(datosEscribir & " " & sDato)
             End If
             impresora.EscribirTexto(" ")
             datosEscribir = sString(Traduc(13053), 22, TipoAlineado.Izquierda)
-            sDato = sDecimal(sTotal, TipoDecimales.Cantidades, 2)
+            sDato = sDecimal(sTotal, TipoDecimales.Basico, 2)
             impresora.EscribirTexto(datosEscribir & " " & sDato)
 
             impresora.EscribirTexto(trabajo.Ralla)
@@ -316,7 +316,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                FiltroTerm = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                FiltroTerm = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' Same guard as for the list option: an empty group filter becomes terminal 0.
                 If FiltroTerm.Trim = "()" Then
                     FiltroTerm = " (Terminal = 0) "

@@ -120,7 +120,7 @@ Partial Public Class SalesReports3
                                                        39,
                                                        zFormatStr.TipoAlineado.Izquierda)
                 TextoSaldo = zFormatStr.sDecimal(TotalSubcaja,
-                                                      zFormatStr.TipoDecimales.Fijo,
+                                                      zFormatStr.TipoDecimales.Basico,
                                                       2,
                                                       True,
                                                       False,
@@ -137,7 +137,7 @@ Partial Public Class SalesReports3
                                                        39,
                                                        zFormatStr.TipoAlineado.Izquierda)
             TextoSaldo = zFormatStr.sDecimal(TotalParcial,
-                                                  zFormatStr.TipoDecimales.Fijo,
+                                                  zFormatStr.TipoDecimales.Basico,
                                                   2,
                                                   True,
                                                   False,
@@ -156,10 +156,10 @@ Partial Public Class SalesReports3
 
             ' Select() with no filter returns every row of the table.
             For Each Fila As DsInformesTres.FpCajaRow In TablaFpCaja.Select()
-                ' Units use the Recortado mode with no decimals, unlike the money columns, in a
+                ' Units print with no decimals, unlike the money columns, in a
                 ' 5-character left-aligned field.
                 Unidades = zFormatStr.sDecimal(Fila.Numerico1,
-                                      zFormatStr.TipoDecimales.Recortado,
+                                      zFormatStr.TipoDecimales.Basico,
                                       0,
                                       True,
                                       False,
@@ -169,7 +169,7 @@ Partial Public Class SalesReports3
                                                  33,
                                                  zFormatStr.TipoAlineado.Izquierda)
                 Total = zFormatStr.sDecimal(Fila.Numerico2,
-                                            zFormatStr.TipoDecimales.Fijo,
+                                            zFormatStr.TipoDecimales.Basico,
                                             2,
                                             True,
                                             False,
@@ -191,7 +191,7 @@ Partial Public Class SalesReports3
                                                     37,
                                                     zFormatStr.TipoAlineado.Izquierda)
             Total = zFormatStr.sDecimal(TotalUn,
-                                        zFormatStr.TipoDecimales.Fijo,
+                                        zFormatStr.TipoDecimales.Basico,
                                         2,
                                         True,
                                         False,

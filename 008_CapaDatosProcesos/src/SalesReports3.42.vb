@@ -74,7 +74,7 @@ Partial Public Class SalesReports3
 
             If Me.ParametroSQL("OpcionListar") = "'G'" Then
                 Dim Where1 As String = ""
-                Where1 = GroupFilterBuilder.FiltroTerminalesGrupoTV(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Where1 = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 If Where1.Trim = "()" Then
                     Where1 = " (Documentos_Lineas.Terminal = 0) "
                 End If
@@ -478,7 +478,7 @@ Partial Public Class SalesReports3
             For Each Rowdep In TablaDeparPlus.Select("", "Numerico3,NumericoInt1")
                 If MiLetra = 0 Then
                     Print.EscribirTexto(vt.Ralla)
-                    Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
+                    Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
                     Texto1 = zFormatStr.sString(Rowdep.Cadena2, 23, zFormatStr.TipoAlineado.Izquierda)
                     Print.EscribirTexto(Texto & " " & Texto1)
                     Print.EscribirTexto(vt.Ralla)
@@ -492,19 +492,19 @@ Partial Public Class SalesReports3
                     Print.EscribirTexto(" ")
                     Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
 
-                    Texto3 = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    Texto3 = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
 
                     Print.EscribirTexto(Texto2 & " " & Texto3)
 
                     Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
 
-                    Texto3 = zFormatStr.sDecimal(TotImportes, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    Texto3 = zFormatStr.sDecimal(TotImportes, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     Print.EscribirTexto(Texto2 & " " & Texto3)
 
                     TotUnidades = 0
                     TotImportes = 0
                     Print.EscribirTexto(vt.Ralla)
-                    Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
+                    Texto = zFormatStr.sDecimal(Rowdep.Numerico3, zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
                     Texto1 = zFormatStr.sString(Rowdep.Cadena2, 23, zFormatStr.TipoAlineado.Izquierda)
                     Print.EscribirTexto(Texto & " " & Texto1)
                     Print.EscribirTexto(vt.Ralla)
@@ -514,10 +514,10 @@ Partial Public Class SalesReports3
                 'Empezamos con el detalle:
 
                 Texto = zFormatStr.sString(Rowdep.Cadena1, ancTexto, zFormatStr.TipoAlineado.Izquierda)
-                Texto1 = zFormatStr.sDecimal(Rowdep.Numerico1, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                Texto2 = zFormatStr.sDecimal(Rowdep.Numerico2, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Texto1 = zFormatStr.sDecimal(Rowdep.Numerico1, zFormatStr.TipoDecimales.Basico, 3, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                Texto2 = zFormatStr.sDecimal(Rowdep.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 
-                Texto3 = zFormatStr.sDecimal(Rowdep.NumericoInt1, zFormatStr.TipoDecimales.NoTiene_Decimales, 0, False, False, 3, zFormatStr.TipoAlineado.Derecha)
+                Texto3 = zFormatStr.sDecimal(Rowdep.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, False, False, 3, zFormatStr.TipoAlineado.Derecha)
                 Print.EscribirTexto(Texto3 & " " & Texto & " " & Texto1 & " " & Texto2)
 
                 TotUnidades = TotUnidades + Rowdep.Numerico1
@@ -536,11 +536,11 @@ Partial Public Class SalesReports3
                 Print.EscribirTexto(" ")
                 Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
 
-                Texto3 = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Con_MaxDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                Texto3 = zFormatStr.sDecimal(TotUnidades, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Print.EscribirTexto(Texto2 & " " & Texto3)
                 Texto2 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
 
-                Texto3 = zFormatStr.sDecimal(TotImportes, zFormatStr.TipoDecimales.Con_DecimalesFijos, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                Texto3 = zFormatStr.sDecimal(TotImportes, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Print.EscribirTexto(Texto2 & " " & Texto3)
 
             End If

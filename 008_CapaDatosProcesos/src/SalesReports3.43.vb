@@ -66,7 +66,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'G'" Then
 
-                Dim bloq2 As String = GroupFilterBuilder.FiltroGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Packs.")
+                Dim bloq2 As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Packs.")
                 If bloq2.Trim = "()" Then bloq2 = " (Documentos_Packs.Terminal = 0) "
 
                 If ParametroSQL("Turno") = "'T'" Then
@@ -208,7 +208,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'G'" Then
 
-                Dim bloq4 As String = GroupFilterBuilder.FiltroGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim bloq4 As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 If bloq4.Trim = "()" Then bloq4 = " (Documentos_Lineas.Terminal = 0) "
 
                 If ParametroSQL("Turno") = "'T'" Then
@@ -357,7 +357,7 @@ Partial Public Class SalesReports3
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
                 Dim Bloq As String = ""
-                Bloq = GroupFilterBuilder.FiltroGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "dbo.Documentos_Cabecera.")
+                Bloq = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "dbo.Documentos_Cabecera.")
                 If Bloq.Trim = "()" Then Bloq = " (Documentos_Cabecera.Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     Where = "dbo.Documentos_Cabecera.Tipo <> 4" & _

@@ -122,7 +122,7 @@ Partial Public Class SalesReports3
 
                 If Term_Ant = 0 Then
                     Ipg.EscribirTexto(Vt.Ralla)
-                    Cadena = zFormatStr.sDecimal(Linea.NumericoInt1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = zFormatStr.sDecimal(Linea.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
                     Cadena2 = zFormatStr.sString(Linea.Cadena2, 30, zFormatStr.TipoAlineado.Izquierda)
                     Ipg.EscribirTexto(Cadena & " " & Cadena2)
                     Ipg.EscribirTexto(Vt.Ralla)
@@ -138,16 +138,16 @@ Partial Public Class SalesReports3
                     '--- SUBTOTALES ----
                     Ipg.EscribirTexto(Vt.Ralla)
                     Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                    Cadena2 = zFormatStr.sDecimal(CR_Ant, zFormatStr.TipoDecimales.cDecimos, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    Cadena2 = zFormatStr.sDecimal(CR_Ant, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     Ipg.EscribirTexto(Cadena1 & " " & Cadena2)
 
                     Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(6587), 20, zFormatStr.TipoAlineado.Izquierda)
-                    Cadena2 = zFormatStr.sDecimal(CP_Ant, zFormatStr.TipoDecimales.cLibre, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    Cadena2 = zFormatStr.sDecimal(CP_Ant, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     Ipg.EscribirTexto(Cadena1 & " " & Cadena2)
                     Ipg.EscribirTexto(Vt.Ralla)
 
                     'Cambia de Terminal.
-                    Cadena = zFormatStr.sDecimal(Linea.NumericoInt1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = zFormatStr.sDecimal(Linea.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Izquierda)
                     Cadena2 = zFormatStr.sString(Linea.Cadena2, 30, zFormatStr.TipoAlineado.Izquierda)
                     Ipg.EscribirTexto(Cadena & " " & Cadena2)
                     Ipg.EscribirTexto(Vt.Ralla)
@@ -158,15 +158,15 @@ Partial Public Class SalesReports3
                 End If
 
                 If Listado_incluidos_en_ticket = 1 Then
-                    Cadena = zFormatStr.sDecimal(Linea.Numerico1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, mAncho_Descrip, zFormatStr.TipoAlineado.Izquierda)
+                    Cadena = zFormatStr.sDecimal(Linea.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, mAncho_Descrip, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 If Listado_incluidos_en_ticket = 2 Then
                     Cadena = zFormatStr.sString(Linea.Cadena1, mAncho_Descrip, zFormatStr.TipoAlineado.Izquierda)
                 End If
 
-                Cadena1 = zFormatStr.sDecimal(Linea.Numerico2, zFormatStr.TipoDecimales.cLibre, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                Cadena2 = zFormatStr.sDecimal(Linea.Numerico3, zFormatStr.TipoDecimales.cDosDecimales, 2, True, False, 5, zFormatStr.TipoAlineado.Derecha)
-                Str_Registro = zFormatStr.sDecimal(Linea.Numerico4, zFormatStr.TipoDecimales.cLibre, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Cadena1 = zFormatStr.sDecimal(Linea.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = zFormatStr.sDecimal(Linea.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Derecha)
+                Str_Registro = zFormatStr.sDecimal(Linea.Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
 
                 Ipg.EscribirTexto(Cadena & " " & Cadena1 & " " & Cadena2 & " " & Str_Registro)
 
@@ -183,11 +183,11 @@ Partial Public Class SalesReports3
             If Term_Ant > 0 Then
                 Ipg.EscribirTexto(Vt.Ralla)
                 Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                Cadena2 = zFormatStr.sDecimal(CR_Ant, zFormatStr.TipoDecimales.cDecimos, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = zFormatStr.sDecimal(CR_Ant, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Ipg.EscribirTexto(Cadena1 & " " & Cadena2)
 
                 Cadena1 = zFormatStr.sString(Traducs.Traducs.Traduc(6587), 20, zFormatStr.TipoAlineado.Izquierda)
-                Cadena2 = zFormatStr.sDecimal(CP_Ant, zFormatStr.TipoDecimales.cLibre, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = zFormatStr.sDecimal(CP_Ant, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 Ipg.EscribirTexto(Cadena1 & " " & Cadena2)
             End If
 

@@ -73,7 +73,7 @@ Public Class SalesReports3
                 'Si había más de un terminal los separaba por comas y no era correcto.
 
                 Dim xTerminales As String = ""
-                xTerminales = GroupFilterBuilder.agzf(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
+                xTerminales = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
                 If xTerminales.Trim = "()" Then
                     xTerminales = " (Terminal = 0) "
                 End If
@@ -343,7 +343,7 @@ Public Class SalesReports3
                 'Si había más de un terminal los separaba por comas y no era correcto.
 
                 Dim xTerminales As String = ""
-                xTerminales = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                xTerminales = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If xTerminales.Trim = "()" Then
                     xTerminales = " (Terminal = 0) "
                 End If

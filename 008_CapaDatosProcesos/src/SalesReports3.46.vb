@@ -121,10 +121,10 @@ Public Class SalesReports3
                 cli_imp.EscribirTexto(vartra.Ralla)
                 texto = Traduc(6841)
                 texto2 = CapaUtil.zFormatStr.sString(texto, 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                texto3 = CapaUtil.zFormatStr.sDecimal(DRD.Numerico2, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 8, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                texto3 = CapaUtil.zFormatStr.sDecimal(DRD.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 8, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 cli_imp.EscribirTexto(texto2 & "  " & texto3)
                 texto = CapaUtil.zFormatStr.sString(Traduc(5899), 30, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                texto2 = CapaUtil.zFormatStr.sDecimal(DRD.Numerico1, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 8, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                texto2 = CapaUtil.zFormatStr.sDecimal(DRD.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 8, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 cli_imp.EscribirTexto(texto & "  " & texto2)
 
                 cli_imp.EscribirTexto(vartra.Ralla)
@@ -143,9 +143,9 @@ Public Class SalesReports3
                     Dim DRK As DsInformes.IvaRow
                     DRK = DRV3(bxa)
 
-                    texto = CapaUtil.zFormatStr.sDecimal(DRK.Numerico1, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                    texto2 = CapaUtil.zFormatStr.sDecimal(DRK.Numerico2, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                    texto3 = CapaUtil.zFormatStr.sDecimal(DRK.Numerico3, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    texto = CapaUtil.zFormatStr.sDecimal(DRK.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    texto2 = CapaUtil.zFormatStr.sDecimal(DRK.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    texto3 = CapaUtil.zFormatStr.sDecimal(DRK.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     cli_imp.EscribirTexto(texto & "  " & texto2 & "  " & texto3)
                 Next
 
@@ -166,13 +166,13 @@ Public Class SalesReports3
             diftot = totentra - totsal
 
             texto = CapaUtil.zFormatStr.sString(Traduc(6842), 29, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            texto2 = CapaUtil.zFormatStr.sDecimal(totentra, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            texto2 = CapaUtil.zFormatStr.sDecimal(totentra, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             cli_imp.EscribirTexto(texto & " " & texto2)
             texto = CapaUtil.zFormatStr.sString(Traduc(6843), 29, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            texto2 = CapaUtil.zFormatStr.sDecimal(totsal, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            texto2 = CapaUtil.zFormatStr.sDecimal(totsal, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             cli_imp.EscribirTexto(texto & " " & texto2)
             texto = CapaUtil.zFormatStr.sString(Traduc(1484), 29, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            texto2 = CapaUtil.zFormatStr.sDecimal(diftot, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            texto2 = CapaUtil.zFormatStr.sDecimal(diftot, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             cli_imp.EscribirTexto(texto & " " & texto2)
 
             cli_imp.EscribirTexto(vartra.Ralla)
@@ -205,9 +205,9 @@ Public Class SalesReports3
             ' and are not added to the grand total.
             For idx = 1 To 99
                 If vas(idx) > 0 Then
-                    texto = CapaUtil.zFormatStr.sDecimal(vas1(idx), CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    texto = CapaUtil.zFormatStr.sDecimal(vas1(idx), CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     texto2 = CapaUtil.zFormatStr.sString(vas2(idx), 23, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    texto3 = CapaUtil.zFormatStr.sDecimal(vas3(idx), CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    texto3 = CapaUtil.zFormatStr.sDecimal(vas3(idx), CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     cli_imp.EscribirTexto(texto & " " & texto2 & " " & texto3)
                     ' The grand total covers only the codes printed above. For example, codes 1
                     ' and 3 with 120.50 and 30.00 give 150.50.
@@ -216,7 +216,7 @@ Public Class SalesReports3
             Next
             cli_imp.EscribirTexto(" ")
             texto = CapaUtil.zFormatStr.sString(Traduc(1384), 27, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-            texto2 = CapaUtil.zFormatStr.sDecimal(totbaseix, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            texto2 = CapaUtil.zFormatStr.sDecimal(totbaseix, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             cli_imp.EscribirTexto(texto & " " & texto2)
             cli_imp.EscribirTexto(vartra.Ralla)
             cli_imp.EscribirTexto(" ")
@@ -333,24 +333,24 @@ Public Class SalesReports3
                     If HayDatos Then
                         cli_imp.EscribirTexto(vartra.Ralla)
                         texto = CapaUtil.zFormatStr.sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                        texto2 = CapaUtil.zFormatStr.sDecimal(subtotal, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                        texto2 = CapaUtil.zFormatStr.sDecimal(subtotal, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                         cli_imp.EscribirTexto(texto & " " & texto2)
                         cli_imp.EscribirTexto(vartra.Ralla)
                     End If
-                    texto = CapaUtil.zFormatStr.sFecha(DL.Fecha, CapaUtil.zFormatStr.TipoFecha.fecha, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    texto = CapaUtil.zFormatStr.sFecha(DL.Fecha, CapaUtil.zFormatStr.TipoFecha.SoloFecha, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     cli_imp.EscribirTexto(Traduc(3369) & texto)
                     cli_imp.EscribirTexto(Traduc(1375) & "  T " & Traduc(3531).ToUpper & " " & rH & "  " & Traduc(3370).ToUpper & " TL C D M.I M.D")
                     cli_imp.EscribirTexto(vartra.Ralla)
                     feaux = DL.Fecha
                     subtotal = 0
                 End If
-                texto = CapaUtil.zFormatStr.sFecha(DL.Hora_Traspaso, CapaUtil.zFormatStr.TipoFecha.horaminuto, Nothing, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                texto2 = CapaUtil.zFormatStr.sDecimal(DL.Turno, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 1, CapaUtil.zFormatStr.TipoAlineado.Centro)
-                sEmpleado = CapaUtil.zFormatStr.sDecimal(DL.Empleado_Traspaso, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 4, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                texto = CapaUtil.zFormatStr.sFecha(DL.Hora_Traspaso, CapaUtil.zFormatStr.TipoFecha.SoloHoraMin, Nothing, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                texto2 = CapaUtil.zFormatStr.sDecimal(DL.Turno, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 1, CapaUtil.zFormatStr.TipoAlineado.Centro)
+                sEmpleado = CapaUtil.zFormatStr.sDecimal(DL.Empleado_Traspaso, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 4, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 sDescrip = CapaUtil.zFormatStr.sString(DL.Descripcion, longdescrip, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                sImporte = CapaUtil.zFormatStr.sDecimal(DL.Total_Linea, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 8, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                sMesa = CapaUtil.zFormatStr.sDecimal(DL.Mesa, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                sMesaDestino = CapaUtil.zFormatStr.sDecimal(DL.Mesa_Destino, CapaUtil.zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                sImporte = CapaUtil.zFormatStr.sDecimal(DL.Total_Linea, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 8, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                sMesa = CapaUtil.zFormatStr.sDecimal(DL.Mesa, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                sMesaDestino = CapaUtil.zFormatStr.sDecimal(DL.Mesa_Destino, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 If AppConfiguration.EsModoBonos() OrElse AppConfiguration.EsModoBonosMixto() Then
                     ' The type column combines the transfer type (T or L) with, in bonus mode, the
@@ -381,7 +381,7 @@ Public Class SalesReports3
             If HayDatos Then
                 cli_imp.EscribirTexto(vartra.Ralla)
                 texto = CapaUtil.zFormatStr.sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                texto2 = CapaUtil.zFormatStr.sDecimal(subtotal, CapaUtil.zFormatStr.TipoDecimales.ConDecimales, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                texto2 = CapaUtil.zFormatStr.sDecimal(subtotal, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 cli_imp.EscribirTexto(texto & " " & texto2)
                 cli_imp.EscribirTexto(vartra.Ralla)
             End If

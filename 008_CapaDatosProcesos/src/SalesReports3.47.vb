@@ -114,7 +114,7 @@ Partial Public Class SalesReports3
 						Tex1 = CapaUtil.zFormatStr.sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
 						' 20 characters of label, one space and 11 of amount give a 32-character
 						' total line.
-						Tex2 = CapaUtil.zFormatStr.sDecimal(Tot_Mesa, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+						Tex2 = CapaUtil.zFormatStr.sDecimal(Tot_Mesa, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 						Impresion.EscribirTexto(Tex1 & " " & Tex2)
 						Impresion.EscribirTexto(Linea.Ralla)
 					End If
@@ -122,8 +122,8 @@ Partial Public Class SalesReports3
 					If Registro.Salon = 0 And Registro.Mesa = 0 Then
 						Impresion.EscribirTexto(Traduc(6671))
 					Else
-						Tex1 = CapaUtil.zFormatStr.sDecimal(Registro.Salon, CapaUtil.zFormatStr.TipoDecimales.Numero, 0, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-						Tex2 = CapaUtil.zFormatStr.sDecimal(Registro.Mesa, CapaUtil.zFormatStr.TipoDecimales.Numero, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+						Tex1 = CapaUtil.zFormatStr.sDecimal(Registro.Salon, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+						Tex2 = CapaUtil.zFormatStr.sDecimal(Registro.Mesa, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
 						Impresion.EscribirTexto(Traduc(3979) & " " & Tex1 & "   " & Traduc(3980) & " " & Tex2)
 					End If
 					Texto = Traduc(1375) + "  T " + Traduc(3531).ToUpper() + " " + Concepto + "  " + Traduc(3370).ToUpper() + " TL C D M.D"
@@ -136,12 +136,12 @@ Partial Public Class SalesReports3
 					Tot_Mesa = 0
 				End If
 
-				Tex1 = CapaUtil.zFormatStr.sFecha(Registro.Hora_Traspaso, CapaUtil.zFormatStr.TipoFecha.Hora, Nothing, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-				Tex2 = CapaUtil.zFormatStr.sDecimal(Registro.Turno, CapaUtil.zFormatStr.TipoDecimales.Numero, 0, True, False, 1, CapaUtil.zFormatStr.TipoAlineado.Centro)
-				Tex3 = CapaUtil.zFormatStr.sDecimal(Registro.Empleado_Traspaso, CapaUtil.zFormatStr.TipoDecimales.Numero, 0, True, False, 4, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+				Tex1 = CapaUtil.zFormatStr.sFecha(Registro.Hora_Traspaso, CapaUtil.zFormatStr.TipoFecha.SoloHoraMin, Nothing, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+				Tex2 = CapaUtil.zFormatStr.sDecimal(Registro.Turno, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 1, CapaUtil.zFormatStr.TipoAlineado.Centro)
+				Tex3 = CapaUtil.zFormatStr.sDecimal(Registro.Empleado_Traspaso, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 4, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 				Tex4 = CapaUtil.zFormatStr.sString(Registro.Descripcion, AnchoCampo, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-				Tex5 = CapaUtil.zFormatStr.sDecimal(Registro.Total_Linea, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 8, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-				Tex9 = CapaUtil.zFormatStr.sDecimal(Registro.Mesa_Destino, CapaUtil.zFormatStr.TipoDecimales.Numero, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+				Tex5 = CapaUtil.zFormatStr.sDecimal(Registro.Total_Linea, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 8, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+				Tex9 = CapaUtil.zFormatStr.sDecimal(Registro.Mesa_Destino, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 3, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
 				' Tipo is not cleared between rows. Only the four combinations of 0 and 1 set a
 				' code here.
@@ -174,7 +174,7 @@ Partial Public Class SalesReports3
 			If Se_Imprimen_Datos = True Then
 				Impresion.EscribirTexto(Linea.Ralla)
 				Tex1 = CapaUtil.zFormatStr.sString(Traduc(5899), 20, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-				Tex2 = CapaUtil.zFormatStr.sDecimal(Tot_Mesa, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+				Tex2 = CapaUtil.zFormatStr.sDecimal(Tot_Mesa, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 11, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 				Impresion.EscribirTexto(Tex1 & " " & Tex2)
 				Impresion.EscribirTexto(Linea.Ralla)
 			End If

@@ -133,8 +133,8 @@ Partial Public Class SalesReports3
                 ' First row: print the heading of its department.
                 If iGrupoProd = 0 Then
                     impresion.EscribirTexto(vt.Ralla)
-                    sString1 = sDecimal(moRow.Numerico5, TipoDecimales.Entero, 0, True, False, 3, TipoAlineado.Izquierda)
-                    sString2 = DepartmentLookup.aied(moRow.Numerico5, True)
+                    sString1 = sDecimal(moRow.Numerico5, TipoDecimales.Basico, 0, True, False, 3, TipoAlineado.Izquierda)
+                    sString2 = DepartmentLookup.ObtenerDescripcion(moRow.Numerico5, True)
                     sString3 = sString(sString2, 30, TipoAlineado.Izquierda)
                     impresion.EscribirTexto(sString1 & " " & sString2)
                     impresion.EscribirTexto(sTextoProducto & "    " & Traduc(3529) & "  " &
@@ -150,17 +150,17 @@ Partial Public Class SalesReports3
                     impresion.EscribirTexto(" ")
 
                     sStringA = sString(Traduc(5986), 20, TipoAlineado.Izquierda)
-                    sString2 = sDecimal(dTotalCantidadGrupoProd, TipoDecimales.Decimales3, 3, True, False, 11, TipoAlineado.Derecha)
+                    sString2 = sDecimal(dTotalCantidadGrupoProd, TipoDecimales.Basico, 3, True, False, 11, TipoAlineado.Derecha)
                     impresion.EscribirTexto(sStringA & " " & sString2)
                     sStringA = sString(Traduc(5899), 20, TipoAlineado.Izquierda)
-                    sString2 = sDecimal(dTotalImporteGrupoProd, TipoDecimales.Decimales2, 2, True, False, 11, TipoAlineado.Derecha)
+                    sString2 = sDecimal(dTotalImporteGrupoProd, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
                     impresion.EscribirTexto(sStringA & " " & sString2)
                     dTotalCantidadGrupoProd = 0
                     dTotalImporteGrupoProd = 0
 
                     impresion.EscribirTexto(vt.Ralla)
-                    sString1 = sDecimal(moRow.Numerico5, TipoDecimales.Entero, 0, True, False, 3, TipoAlineado.Izquierda)
-                    sString2 = DepartmentLookup.aied(moRow.Numerico5, True)
+                    sString1 = sDecimal(moRow.Numerico5, TipoDecimales.Basico, 0, True, False, 3, TipoAlineado.Izquierda)
+                    sString2 = DepartmentLookup.ObtenerDescripcion(moRow.Numerico5, True)
                     impresion.EscribirTexto(sString1 & " " & sString2)
                     impresion.EscribirTexto(sTextoProducto & "    " & Traduc(3529) & "  " &
                                      Traduc(3370))
@@ -170,11 +170,11 @@ Partial Public Class SalesReports3
 
                 ' Setting 1 prints the numeric code (Numerico3) and setting 2 prints the text
                 ' (Cadena1), both in the first column.
-                If Me.aayd = 1 Then sString1 = sDecimal(moRow.Numerico3, TipoDecimales.Entero, 0, True, False, iAnchoCantidad, TipoAlineado.Izquierda)
+                If Me.aayd = 1 Then sString1 = sDecimal(moRow.Numerico3, TipoDecimales.Basico, 0, True, False, iAnchoCantidad, TipoAlineado.Izquierda)
                 If Me.aayd = 2 Then sString1 = sString(moRow.Cadena1, iAnchoCantidad, TipoAlineado.Izquierda)
 
-                sString2 = sDecimal(moRow.Numerico1, TipoDecimales.Decimales3, 3, True, False, 8, TipoAlineado.Derecha)
-                sString3 = sDecimal(moRow.Numerico2, TipoDecimales.Decimales2, 2, True, False, 8, TipoAlineado.Derecha)
+                sString2 = sDecimal(moRow.Numerico1, TipoDecimales.Basico, 3, True, False, 8, TipoAlineado.Derecha)
+                sString3 = sDecimal(moRow.Numerico2, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
 
                 impresion.EscribirTexto(sString1 & " " & sString2 & " " & sString3)
 
@@ -197,10 +197,10 @@ Partial Public Class SalesReports3
                 impresion.EscribirTexto(" ")
 
                 sStringA = sString(Traduc(5986), 20, TipoAlineado.Izquierda)
-                sString2 = sDecimal(dTotalCantidadGrupoProd, TipoDecimales.Decimales3, 3, True, False, 11, TipoAlineado.Derecha)
+                sString2 = sDecimal(dTotalCantidadGrupoProd, TipoDecimales.Basico, 3, True, False, 11, TipoAlineado.Derecha)
                 impresion.EscribirTexto(sStringA & " " & sString2)
                 sStringA = sString(Traduc(5899), 20, TipoAlineado.Izquierda)
-                sString2 = sDecimal(dTotalImporteGrupoProd, TipoDecimales.Decimales2, 2, True, False, 11, TipoAlineado.Derecha)
+                sString2 = sDecimal(dTotalImporteGrupoProd, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
                 impresion.EscribirTexto(sStringA & " " & sString2)
 
                 impresion.EscribirTexto(vt.Ralla)
@@ -210,10 +210,10 @@ Partial Public Class SalesReports3
             ' Label 25 plus space plus value 11 gives 37 characters, within the minimum width of
             ' 56.
             sStringA = sString(Traduc(6051), 25, TipoAlineado.Izquierda)
-            sString2 = sDecimal(iTotalCantidad, TipoDecimales.Decimales3, 3, True, False, 11, TipoAlineado.Derecha)
+            sString2 = sDecimal(iTotalCantidad, TipoDecimales.Basico, 3, True, False, 11, TipoAlineado.Derecha)
             impresion.EscribirTexto(sStringA & " " & sString2)
             sStringA = sString(Traduc(6188), 25, TipoAlineado.Izquierda)
-            sString2 = sDecimal(iTotalImporte, TipoDecimales.Decimales2, 2, True, False, 11, TipoAlineado.Derecha)
+            sString2 = sDecimal(iTotalImporte, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
             impresion.EscribirTexto(sStringA & " " & sString2)
             impresion.EscribirTexto(vt.Ralla)
 

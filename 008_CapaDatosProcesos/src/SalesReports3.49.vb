@@ -61,7 +61,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim NumeroTer As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim NumeroTer As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If NumeroTer.Trim = "()" Then
                     NumeroTer = " (Terminal = 0) "
                 End If
@@ -267,7 +267,7 @@ Partial Public Class SalesReports3
                 Else
                     ComensaOper = 0
                 End If
-                TotalComOp = sDecimal(ComensaOper, zFormatStr.TipoDecimales.TotalImportes, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                TotalComOp = sDecimal(ComensaOper, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 ' Row layout is 5 + 1 + 5 + 5 + 5 + 1 + 11 = 33 characters, which fits within the
                 ' 56-character minimum.
                 Impresion.EscribirTexto(TextoImp & " " & TotalOper & "     " & TotalComens & " " & TotalComOp)
@@ -295,7 +295,7 @@ Partial Public Class SalesReports3
                 PromedioOper = 0
             End If
             TextoImp = sString("TOTAL COMENSALES/OPERACIÓN", 30, zFormatStr.TipoAlineado.Izquierda)
-            TotalComens = sDecimal(PromedioOper, zFormatStr.TipoDecimales.TotalImportes, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+            TotalComens = sDecimal(PromedioOper, zFormatStr.TipoDecimales.Basico, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
             Impresion.EscribirTexto(TextoImp & " " & TotalComens)
 
             Impresion.EscribirTexto(DatosImp.Ralla)

@@ -232,7 +232,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'G'" Then
 
-                strTerminalesArray = GroupFilterBuilder.GenerarStringTerminalesInfArray(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                strTerminalesArray = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 If strTerminalesArray.Trim() = "()" Then
                     strTerminalesArray = " (Documentos_Lineas.Terminal = 0) "
                 End If

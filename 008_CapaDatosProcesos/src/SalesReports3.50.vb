@@ -106,23 +106,23 @@ Partial Public Class SalesReports3
                     If Existe Then
                         Impress.EscribirTexto(VTrab.Ralla)
                         Nombre = zFormatStr.sString(Traduc(5899), 20, TipoAlineado.Izquierda)
-                        FechaReal = zFormatStr.sDecimal(Base2, zFormatStr.TipoDecimales.Moneda, 2, True, False, 11, TipoAlineado.Derecha)
+                        FechaReal = zFormatStr.sDecimal(Base2, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
                         Impress.EscribirTexto(Nombre & " " & FechaReal)
                         Impress.EscribirTexto(VTrab.Ralla)
                     End If
 
-                    Nombre = zFormatStr.sFecha(Fila.Fecha, zFormatStr.TipoFecha.Defecto, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
+                    Nombre = zFormatStr.sFecha(Fila.Fecha, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
                     Impress.EscribirTexto(Traduc(3369) & Nombre)
                     Impress.EscribirTexto(Traduc(1375) & "  T   " & Traduc(3531).ToUpper & " " & VDescripArticulos & "    TOTAL TL C D")
                     Impress.EscribirTexto(VTrab.Ralla)
                     FechaAnterior = Fila.Fecha
                     Base2 = 0
                 End If
-                Nombre = zFormatStr.sFecha(Fila.Hora_Anulacion, zFormatStr.TipoFecha.SoloHora, Nothing, 5, zFormatStr.TipoAlineado.Izquierda)
-                FechaReal = zFormatStr.sDecimal(Fila.Turno, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 1, TipoAlineado.Centro)
-                Terminal = zFormatStr.sDecimal(Fila.Empleado_Anulacion, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, TipoAlineado.Derecha)
+                Nombre = zFormatStr.sFecha(Fila.Hora_Anulacion, zFormatStr.TipoFecha.SoloHoraMin, Nothing, 5, zFormatStr.TipoAlineado.Izquierda)
+                FechaReal = zFormatStr.sDecimal(Fila.Turno, zFormatStr.TipoDecimales.Basico, 0, True, False, 1, TipoAlineado.Centro)
+                Terminal = zFormatStr.sDecimal(Fila.Empleado_Anulacion, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, TipoAlineado.Derecha)
                 Descripcion = zFormatStr.sString(Fila.Descripcion, VLongitudDesc, TipoAlineado.Izquierda)
-                Dim ImporteArt As String = zFormatStr.sDecimal(Fila.Total, zFormatStr.TipoDecimales.Moneda, 2, True, False, 8, TipoAlineado.Derecha)
+                Dim ImporteArt As String = zFormatStr.sDecimal(Fila.Total, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
                 ' In restaurant or cafeteria mode the code is two letters built from the void type
                 ' and the order type. Otherwise only the void type is shown, and order type 1
                 ' gives a blank code.
@@ -204,7 +204,7 @@ Partial Public Class SalesReports3
             If Existe Then
                 Impress.EscribirTexto(VTrab.Ralla)
                 Nombre = zFormatStr.sString(Traduc(5899), 20, TipoAlineado.Izquierda)
-                FechaReal = zFormatStr.sDecimal(Base2, zFormatStr.TipoDecimales.Moneda, 2, True, False, 11, TipoAlineado.Derecha)
+                FechaReal = zFormatStr.sDecimal(Base2, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
                 Impress.EscribirTexto(Nombre & " " & FechaReal)
                 Impress.EscribirTexto(VTrab.Ralla)
             End If

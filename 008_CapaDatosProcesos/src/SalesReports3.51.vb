@@ -181,11 +181,11 @@ Partial Public Class SalesReports3
 
 
                         cadena = sString(fila.Numero_Documento, 18, TipoAlineado.Izquierda)
-                        cadena1 = sDecimal(Base, TipoDecimales.SeisDecSinTerminados, 2, True, False, 7, TipoAlineado.Derecha)
-                        cadena2 = sDecimal(Cuota, TipoDecimales.SeisDecSinTerminados, 2, True, False, 6, TipoAlineado.Derecha)
-                        cadena3 = sDecimal(total, TipoDecimales.SeisDecSinTerminados, 2, True, False, 9, TipoAlineado.Derecha)
-                        cadena4 = sDecimal(fila.Num_Impresiones, TipoDecimales.sinDecimales, 0, True, False, 1, TipoAlineado.Derecha)
-                        cadena5 = sDecimal(fila.Primera_FormaPago, TipoDecimales.sinDecimales, 0, True, False, 2, TipoAlineado.Derecha)
+                        cadena1 = sDecimal(Base, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
+                        cadena2 = sDecimal(Cuota, TipoDecimales.Basico, 2, True, False, 6, TipoAlineado.Derecha)
+                        cadena3 = sDecimal(total, TipoDecimales.Basico, 2, True, False, 9, TipoAlineado.Derecha)
+                        cadena4 = sDecimal(fila.Num_Impresiones, TipoDecimales.Basico, 0, True, False, 1, TipoAlineado.Derecha)
+                        cadena5 = sDecimal(fila.Primera_FormaPago, TipoDecimales.Basico, 0, True, False, 2, TipoAlineado.Derecha)
 
                         imp.EscribirTexto(cadena & " " & cadena1 & " " & cadena2 & " " & cadena3 & " " & cadena4 & " " & cadena5)
 
@@ -199,9 +199,9 @@ Partial Public Class SalesReports3
                 Next
 
                 imp.EscribirTexto(Variables.Ralla)
-                cadena = sDecimal(sumaBase, TipoDecimales.SeisDecSinTerminados, 2, True, False, 10, TipoAlineado.Derecha)
-                cadena1 = sDecimal(sumaCuota, TipoDecimales.SeisDecSinTerminados, 2, True, False, 8, TipoAlineado.Derecha)
-                cadena2 = sDecimal(sumaTotal, TipoDecimales.SeisDecSinTerminados, 2, True, False, 10, TipoAlineado.Derecha)
+                cadena = sDecimal(sumaBase, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                cadena1 = sDecimal(sumaCuota, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
+                cadena2 = sDecimal(sumaTotal, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
                 imp.EscribirTexto(Traducs.Traducs.Traduc(3777) & cadena & " " & cadena1 & " " & cadena2)
                 imp.EscribirTexto(Variables.Ralla)
 
@@ -215,9 +215,9 @@ Partial Public Class SalesReports3
                 For Each filaIva In dtIva
 
                     If filaIva.Terminal = term(row) Then
-                        cadena = sDecimal(filaIva.Numerico1, TipoDecimales.CincoDecSinTerminados, 2, True, False, 5, TipoAlineado.Izquierda)
-                        cadena1 = sDecimal(filaIva.Numerico2, TipoDecimales.SeisDecSinTerminados, 2, True, False, 10, TipoAlineado.Derecha)
-                        cadena2 = sDecimal(filaIva.Numerico3, TipoDecimales.SeisDecSinTerminados, 2, True, False, 10, TipoAlineado.Derecha)
+                        cadena = sDecimal(filaIva.Numerico1, TipoDecimales.Basico, 2, True, False, 5, TipoAlineado.Izquierda)
+                        cadena1 = sDecimal(filaIva.Numerico2, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
+                        cadena2 = sDecimal(filaIva.Numerico3, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
                         imp.EscribirTexto(cadena & "    " & cadena1 & "     " & cadena2)
 
@@ -242,10 +242,10 @@ Partial Public Class SalesReports3
                 For Each filaFp In dtFP
 
                     If filaFp.Terminal = term(row) Then
-                        cadena = sDecimal(filaFp.Numerico1, TipoDecimales.sinDecimales, 0, True, False, 2, TipoAlineado.Izquierda)
+                        cadena = sDecimal(filaFp.Numerico1, TipoDecimales.Basico, 0, True, False, 2, TipoAlineado.Izquierda)
                         cadena1 = sString(filaFp.Cadena1, 20, TipoAlineado.Izquierda)
-                        cadena2 = sDecimal(filaFp.NumericoInt1, TipoDecimales.sinDecimales, 0, True, False, 4, TipoAlineado.Derecha)
-                        cadena3 = sDecimal(filaFp.Numerico2, TipoDecimales.SeisDecSinTerminados, 2, True, False, 10, TipoAlineado.Derecha)
+                        cadena2 = sDecimal(filaFp.NumericoInt1, TipoDecimales.Basico, 0, True, False, 4, TipoAlineado.Derecha)
+                        cadena3 = sDecimal(filaFp.Numerico2, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
                         imp.EscribirTexto(cadena & " " & cadena1 & " " & cadena2 & " " & cadena3)
                         Nume1 = Nume1 + filaFp.NumericoInt1
@@ -256,8 +256,8 @@ Partial Public Class SalesReports3
 
                 imp.EscribirTexto(" ")
 
-                cadena = sDecimal(Nume1, TipoDecimales.sinDecimales, 0, True, False, 4, TipoAlineado.Derecha)
-                cadena1 = sDecimal(Numero2, TipoDecimales.SeisDecSinTerminados, 2, True, False, 10, TipoAlineado.Derecha)
+                cadena = sDecimal(Nume1, TipoDecimales.Basico, 0, True, False, 4, TipoAlineado.Derecha)
+                cadena1 = sDecimal(Numero2, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
                 ' "TOTAL " plus 17 spaces plus one space is 24 characters. That matches the
                 ' 2-character code, the 20-character name and their two spaces, so the totals sit
                 ' under the count and amount columns.

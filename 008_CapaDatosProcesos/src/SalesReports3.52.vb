@@ -418,24 +418,24 @@ Partial Public Class SalesReports3
                 ' The date is printed once per day. This relies on GeneralTable rows having been
                 ' added day by day in date order.
                 If av.Fecha <> vFecha_Ant Then
-                    bCad1 = CapaUtil.zFormatStr.sFecha(av.Fecha, CapaUtil.zFormatStr.TipoFecha.dia_mes_AAAA,
+                    bCad1 = CapaUtil.zFormatStr.sFecha(av.Fecha, CapaUtil.zFormatStr.TipoFecha.SoloFecha,
                                                         Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     bCad2 = CapaUtil.zFormatStr.sString(av.Cadena1, 40, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     impresion.EscribirTexto(bCad1 & " " & bCad2)
                 End If
 
-                bCad1 = CapaUtil.zFormatStr.sDecimal(av.Numerico1, CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+                bCad1 = CapaUtil.zFormatStr.sDecimal(av.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                          2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.derecha)
-                bCad2 = CapaUtil.zFormatStr.sDecimal(av.Numerico2, CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+                bCad2 = CapaUtil.zFormatStr.sDecimal(av.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                          2, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.derecha)
-                bCad3 = CapaUtil.zFormatStr.sDecimal(av.Numerico3, CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+                bCad3 = CapaUtil.zFormatStr.sDecimal(av.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                          2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.derecha)
                 ' The row total is base plus tax, e.g. 100.00 + 21.00 = 121.00.
                 bCad4 = CapaUtil.zFormatStr.sDecimal(av.Numerico1 + av.Numerico3,
-                                                     CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+                                                     CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                      2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.derecha)
                 bCad5 = CapaUtil.zFormatStr.sDecimal(av.NumericoInt1,
-                                                     CapaUtil.zFormatStr.TipoDecimales.cero,
+                                                     CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                      0, True, False, 4, CapaUtil.zFormatStr.TipoAlineado.derecha)
                 impresion.EscribirTexto(bCad1 & " " & bCad2 & " " & bCad3 & " " & bCad4 & " " & bCad5)
 
@@ -447,11 +447,11 @@ Partial Public Class SalesReports3
             Next
             impresion.EscribirTexto(Tv.Ralla)
             Dim total_a_imp As Decimal = base_imp + cuot_imp
-            bCad1 = CapaUtil.zFormatStr.sDecimal(base_imp, CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+            bCad1 = CapaUtil.zFormatStr.sDecimal(base_imp, CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                  2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.derecha)
-            bCad2 = CapaUtil.zFormatStr.sDecimal(cuot_imp, CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+            bCad2 = CapaUtil.zFormatStr.sDecimal(cuot_imp, CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                  2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.derecha)
-            bCad3 = CapaUtil.zFormatStr.sDecimal(total_a_imp, CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+            bCad3 = CapaUtil.zFormatStr.sDecimal(total_a_imp, CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                  2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.derecha)
 
 
@@ -465,9 +465,9 @@ Partial Public Class SalesReports3
             For Each at As DsInformes.IvaRow In Me.IvaTable
                 bCad1 = CapaUtil.zFormatStr.sDecimal(at.Numerico1, CapaUtil.zFormatStr.TipoDecimales.porcentaje,
                                                              2, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                bCad2 = CapaUtil.zFormatStr.sDecimal(at.Numerico2, CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+                bCad2 = CapaUtil.zFormatStr.sDecimal(at.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                          2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.derecha)
-                bCad3 = CapaUtil.zFormatStr.sDecimal(at.Numerico3, CapaUtil.zFormatStr.TipoDecimales.porDefecto,
+                bCad3 = CapaUtil.zFormatStr.sDecimal(at.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico,
                                                          2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.derecha)
 
 

@@ -104,9 +104,9 @@ Partial Public Class SalesReports3
                 ' Within one terminal, documents print by date, then series, then number.
                 For Each Fila In Dt_DocumentosCabecera.Select("Terminal =" & aValores(aDo), "Fecha,Serie,Numero")
                     Cadena1 = CapaUtil.zFormatStr.sString(Fila.Numero_Documento, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                    Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha, CapaUtil.zFormatStr.TipoFecha.Corta, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha, CapaUtil.zFormatStr.TipoFecha.SoloFecha, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     ' The printed total includes the tip.
-                    Cadena3 = CapaUtil.zFormatStr.sDecimal(Fila.Total_Con_Propina, CapaUtil.zFormatStr.TipoDecimales.EstiloEuroOpcionIntentaDecimales, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                    Cadena3 = CapaUtil.zFormatStr.sDecimal(Fila.Total_Con_Propina, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                     Impresora.EscribirTexto(Cadena2 & " " & Cadena1 & " " & Cadena3)
                     ' A positive number means this row credits an earlier document. Its reference
                     ' is the trimmed series followed by the number padded to 8 digits, so series
@@ -117,7 +117,7 @@ Partial Public Class SalesReports3
                         Texto = Texto.PadLeft(8, "0"c)
                         Texto = Fila.Serie_Documento_Abonado.Trim & Texto
                         Cadena1 = CapaUtil.zFormatStr.sString(Texto, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                        Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha_Documento_Abonado, CapaUtil.zFormatStr.TipoFecha.Corta, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                        Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha_Documento_Abonado, CapaUtil.zFormatStr.TipoFecha.SoloFecha, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                         Impresora.EscribirTexto("Docum. Original " & Cadena1 & " " & Cadena2)
                     End If
                     ' This is the opposite link, the credit document issued against this one, and
@@ -128,7 +128,7 @@ Partial Public Class SalesReports3
                         Texto = Texto.PadLeft(8, "0"c)
                         Texto = Fila.Serie_Documento_Abono.Trim & Texto
                         Cadena1 = CapaUtil.zFormatStr.sString(Texto, 18, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                        Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha_Documento_Abono, CapaUtil.zFormatStr.TipoFecha.Corta, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                        Cadena2 = CapaUtil.zFormatStr.sFecha(Fila.Fecha_Documento_Abono, CapaUtil.zFormatStr.TipoFecha.SoloFecha, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                         Impresora.EscribirTexto("Docum. Abono    " & Cadena1 & " " & Cadena2)
                     End If
                 Next

@@ -55,7 +55,7 @@ Partial Public Class SalesReports3
                 End If
             Case "'G'"
                 Dim vSQLTer As String = ""
-                vSQLTer = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                vSQLTer = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If vSQLTer.Trim = "()" Then
                     vSQLTer = " (Terminal = 0) "
                 End If

@@ -63,7 +63,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim ClauseLines As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Terminales")
+                Dim ClauseLines As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Terminales")
                 ' Same substitution as for the line list: "()" would leave an invalid condition.
                 If ClauseLines.Trim = "()" Then
                     ClauseLines = " (Terminal = 0) "
@@ -465,11 +465,11 @@ Partial Public Class SalesReports3
                         Importe_IVA = Documentos.Importe_IVA1 + Documentos.Importe_IVA2 + Documentos.Importe_IVA3 + Documentos.Importe_IVA4 + Documentos.Importe_IVA5
                         Total_Document = Base_IV + Importe_IVA
                         Num_Document = zFormatStr.sString(Documentos.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
-                        Base1 = zFormatStr.sDecimal(Base_IV, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        IVA1 = zFormatStr.sDecimal(Importe_IVA, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                        Total1 = zFormatStr.sDecimal(Total_Document, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                        Num_Print = zFormatStr.sDecimal(Documentos.Num_Impresiones, zFormatStr.TipoDecimales.Sin_Decimales, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
-                        Primera_vez = zFormatStr.sDecimal(Documentos.Primera_FormaPago, zFormatStr.TipoDecimales.Sin_Decimales, 0, True, False, 2, zFormatStr.TipoAlineado.Derecha)
+                        Base1 = zFormatStr.sDecimal(Base_IV, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        IVA1 = zFormatStr.sDecimal(Importe_IVA, zFormatStr.TipoDecimales.Basico, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                        Total1 = zFormatStr.sDecimal(Total_Document, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                        Num_Print = zFormatStr.sDecimal(Documentos.Num_Impresiones, zFormatStr.TipoDecimales.Basico, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
+                        Primera_vez = zFormatStr.sDecimal(Documentos.Primera_FormaPago, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Derecha)
 
                         Imp.EscribirTexto(Num_Document & " " & Base1 & " " & IVA1 & " " & Total1 & " " & Num_Print & " " & Primera_vez)
 
@@ -480,9 +480,9 @@ Partial Public Class SalesReports3
                 Next
 
                 Imp.EscribirTexto(vt.Ralla)
-                Base1 = zFormatStr.sDecimal(Ctbase, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                IVA1 = zFormatStr.sDecimal(CtImporte, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                Total1 = zFormatStr.sDecimal(CtTotal, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Base1 = zFormatStr.sDecimal(Ctbase, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                IVA1 = zFormatStr.sDecimal(CtImporte, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Total1 = zFormatStr.sDecimal(CtTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(3777) & Base1 & " " & IVA1 & " " & Total1)
                 Imp.EscribirTexto(vt.Ralla)
 
@@ -493,9 +493,9 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & aayk)
                 For Each iva_impIva In azjp.Select()
                     If iva_impIva.Terminal = TerminalesFichero(term) Then
-                        Base1 = zFormatStr.sDecimal(iva_impIva.Numerico1, zFormatStr.TipoDecimales.No_Usar, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                        IVA1 = zFormatStr.sDecimal(iva_impIva.Numerico2, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                        Total1 = zFormatStr.sDecimal(iva_impIva.Numerico3, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Base1 = zFormatStr.sDecimal(iva_impIva.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+                        IVA1 = zFormatStr.sDecimal(iva_impIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Total1 = zFormatStr.sDecimal(iva_impIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Imp.EscribirTexto(Base1 & "    " & IVA1 & "     " & Total1)
                     End If
                 Next
@@ -513,10 +513,10 @@ Partial Public Class SalesReports3
 
                 For Each formasPago In azjq.Select()
                     If formasPago.Terminal = TerminalesFichero(term) Then
-                        Num_Print = zFormatStr.sDecimal(formasPago.Numerico1, zFormatStr.TipoDecimales.Sin_Decimales, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        Num_Print = zFormatStr.sDecimal(formasPago.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         DesFPago = zFormatStr.sString(formasPago.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
-                        Num_Document = zFormatStr.sDecimal(formasPago.NumericoInt1, zFormatStr.TipoDecimales.Sin_Decimales, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
-                        Base1 = zFormatStr.sDecimal(formasPago.Numerico2, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Num_Document = zFormatStr.sDecimal(formasPago.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                        Base1 = zFormatStr.sDecimal(formasPago.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 
                         Imp.EscribirTexto(Num_Print & " " & DesFPago & " " & Num_Document & " " & Base1)
 
@@ -529,8 +529,8 @@ Partial Public Class SalesReports3
 
 
                 Imp.EscribirTexto(" ")
-                Num_Print = zFormatStr.sDecimal(Base_IV, zFormatStr.TipoDecimales.Sin_Decimales, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
-                Base1 = zFormatStr.sDecimal(Importe_IVA, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Num_Print = zFormatStr.sDecimal(Base_IV, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                Base1 = zFormatStr.sDecimal(Importe_IVA, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto("TOTAL " & Space(17) & " " & Num_Print & " " & Base1)
                 Imp.EscribirTexto(vt.Ralla)
                 Imp.EscribirTexto(" ")

@@ -51,7 +51,7 @@ Partial Public Class SalesReports3
 
             If ParametroSQL("OpcionListar") = "'G'" Then
                 ' Por grupo
-                wTerminales = GroupFilterBuilder.agzf(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
+                wTerminales = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "")
                 If wTerminales.Trim = "()" Then wTerminales = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     ' Por todos los turnos
@@ -298,10 +298,10 @@ Partial Public Class SalesReports3
 
 
                         Txt1 = zFormatStr.sString(Fila.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
-                        Txt2 = zFormatStr.sDecimal(BasePro, zFormatStr.TipoDecimales.D2, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        Txt3 = zFormatStr.sDecimal(IvaPro, zFormatStr.TipoDecimales.D2, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                        Txt4 = zFormatStr.sDecimal(TotalPro, zFormatStr.TipoDecimales.D2, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                        Txt5 = zFormatStr.sDecimal(Fila.Num_Impresiones, zFormatStr.TipoDecimales.D0, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
+                        Txt2 = zFormatStr.sDecimal(BasePro, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        Txt3 = zFormatStr.sDecimal(IvaPro, zFormatStr.TipoDecimales.Basico, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                        Txt4 = zFormatStr.sDecimal(TotalPro, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                        Txt5 = zFormatStr.sDecimal(Fila.Num_Impresiones, zFormatStr.TipoDecimales.Basico, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
 
                         Imp.EscribirTexto(Txt1 & " " & Txt2 & " " & Txt3 & " " & Txt4 & " " & Txt5)
 
@@ -313,9 +313,9 @@ Partial Public Class SalesReports3
 
                 Imp.EscribirTexto(Z.Ralla)
 
-                Txt1 = zFormatStr.sDecimal(Bases, zFormatStr.TipoDecimales.D2, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                Txt2 = zFormatStr.sDecimal(Ivas, zFormatStr.TipoDecimales.D2, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                Txt3 = zFormatStr.sDecimal(Totales, zFormatStr.TipoDecimales.D2, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Txt1 = zFormatStr.sDecimal(Bases, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Txt2 = zFormatStr.sDecimal(Ivas, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Txt3 = zFormatStr.sDecimal(Totales, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 
                 Imp.EscribirTexto(Traduc(3777) & Txt1 & " " & Txt2 & " " & Txt3)
                 Imp.EscribirTexto(Z.Ralla)
@@ -327,8 +327,8 @@ Partial Public Class SalesReports3
                 For Each FilaIva In DtIva
                     If FilaIva.Terminal = Terminales2(Contaux) Then
                         Txt1 = zFormatStr.sDecimal(FilaIva.Numerico1, zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                        Txt2 = zFormatStr.sDecimal(FilaIva.Numerico2, zFormatStr.TipoDecimales.D2, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                        Txt3 = zFormatStr.sDecimal(FilaIva.Numerico3, zFormatStr.TipoDecimales.D2, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Txt2 = zFormatStr.sDecimal(FilaIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Txt3 = zFormatStr.sDecimal(FilaIva.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Imp.EscribirTexto(Txt1 & "    " & Txt2 & "     " & Txt3)
                     End If
                 Next

@@ -66,7 +66,7 @@ Partial Public Class SalesReports3
             End If
 
             If (ParametroSQL("OpcionListar") = "'G'") Then
-                Dim FiltroGrupo As String = GroupFilterBuilder.ConstruirFiltroGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim FiltroGrupo As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
                 If FiltroGrupo.Trim = "()" Then
                     FiltroGrupo = " (Documentos_Lineas.Terminal = 0) "

@@ -121,8 +121,8 @@ Partial Public Class SalesReports3
                 ' the heading of the first department.
                 If nVprima = 0 Then
                     impresion.EscribirTexto(trabajo.Ralla)
-                    s1 = zFormatStr.sDecimal(fila.Numerico5, zFormatStr.TipoDecimales.Entero, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
-                    s2 = DepartmentLookup.aied(fila.Numerico5, True)
+                    s1 = zFormatStr.sDecimal(fila.Numerico5, zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
+                    s2 = DepartmentLookup.ObtenerDescripcion(fila.Numerico5, True)
                     impresion.EscribirTexto(s1 & " " & s2)
                     impresion.EscribirTexto(cabecera & "    " & Traducs.Traducs.Traduc(3529).ToUpper & "    " & Traducs.Traducs.Traduc(5857).ToUpper & "    " & Traducs.Traducs.Traduc(5993))
                     impresion.EscribirTexto(trabajo.Ralla)
@@ -133,19 +133,19 @@ Partial Public Class SalesReports3
                 If nVprima <> 0 And nVprima <> fila.Numerico5 Then
                     impresion.EscribirTexto(" ")
                     s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
-                    s2 = zFormatStr.sDecimal(nToT1, zFormatStr.TipoDecimales.Cifras, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    s2 = zFormatStr.sDecimal(nToT1, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     impresion.EscribirTexto(s1 & " " & s2)
                     s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5994), 20, zFormatStr.TipoAlineado.Izquierda)
-                    s2 = zFormatStr.sDecimal(nToT2, zFormatStr.TipoDecimales.Valor, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    s2 = zFormatStr.sDecimal(nToT2, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     impresion.EscribirTexto(s1 & " " & s2)
                     s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5995), 20, zFormatStr.TipoAlineado.Izquierda)
-                    s2 = zFormatStr.sDecimal(nToT3, zFormatStr.TipoDecimales.Valor, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                    s2 = zFormatStr.sDecimal(nToT3, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                     impresion.EscribirTexto(s1 & " " & s2)
                     nToT1 = 0 : nToT2 = 0 : nToT3 = 0
                     impresion.EscribirTexto(trabajo.Ralla)
 
-                    s1 = zFormatStr.sDecimal(fila.Numerico5, zFormatStr.TipoDecimales.Entero, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
-                    s2 = DepartmentLookup.aied(fila.Numerico5, True)
+                    s1 = zFormatStr.sDecimal(fila.Numerico5, zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
+                    s2 = DepartmentLookup.ObtenerDescripcion(fila.Numerico5, True)
                     impresion.EscribirTexto(s1 & " " & s2)
                     impresion.EscribirTexto(cabecera & "    " & Traducs.Traducs.Traduc(3529).ToUpper & "    " & Traducs.Traducs.Traduc(5857).ToUpper & "    " & Traducs.Traducs.Traduc(5993))
                     impresion.EscribirTexto(trabajo.Ralla)
@@ -153,11 +153,11 @@ Partial Public Class SalesReports3
 
                 ' The first column follows the same aayd choice as the heading, a numeric code
                 ' when 1 and the Cadena1 text when 2.
-                If aayd = 1 Then s1 = zFormatStr.sDecimal(fila.Numerico3, zFormatStr.TipoDecimales.Entero, 0, True, False, anchoTo, zFormatStr.TipoAlineado.Izquierda)
+                If aayd = 1 Then s1 = zFormatStr.sDecimal(fila.Numerico3, zFormatStr.TipoDecimales.Basico, 0, True, False, anchoTo, zFormatStr.TipoAlineado.Izquierda)
                 If aayd = 2 Then s1 = zFormatStr.sString(fila.Cadena1, anchoTo, zFormatStr.TipoAlineado.Izquierda)
-                s2 = zFormatStr.sDecimal(fila.Numerico1, zFormatStr.TipoDecimales.Cifras, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                s3 = zFormatStr.sDecimal(fila.Numerico2, zFormatStr.TipoDecimales.Valor, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                s4 = zFormatStr.sDecimal(fila.Numerico4, zFormatStr.TipoDecimales.Valor, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                s2 = zFormatStr.sDecimal(fila.Numerico1, zFormatStr.TipoDecimales.Basico, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                s3 = zFormatStr.sDecimal(fila.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                s4 = zFormatStr.sDecimal(fila.Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                 impresion.EscribirTexto(s1 & " " & s2 & " " & s3 & " " & s4)
 
                 ' Subtotals and grand totals are fed by the same row values. Only the subtotals
@@ -178,13 +178,13 @@ Partial Public Class SalesReports3
             If nVprima > 0 Then
                 impresion.EscribirTexto(" ")
                 s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
-                s2 = zFormatStr.sDecimal(nToT1, zFormatStr.TipoDecimales.Cifras, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                s2 = zFormatStr.sDecimal(nToT1, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 impresion.EscribirTexto(s1 & " " & s2)
                 s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5994), 20, zFormatStr.TipoAlineado.Izquierda)
-                s2 = zFormatStr.sDecimal(nToT2, zFormatStr.TipoDecimales.Valor, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                s2 = zFormatStr.sDecimal(nToT2, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 impresion.EscribirTexto(s1 & " " & s2)
                 s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5995), 20, zFormatStr.TipoAlineado.Izquierda)
-                s2 = zFormatStr.sDecimal(nToT3, zFormatStr.TipoDecimales.Valor, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                s2 = zFormatStr.sDecimal(nToT3, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 impresion.EscribirTexto(s1 & " " & s2)
 
                 impresion.EscribirTexto(trabajo.Ralla)
@@ -193,13 +193,13 @@ Partial Public Class SalesReports3
             ' Labels here are 25 wide instead of 20, so a grand-total line is 25 + 1 + 11 = 37
             ' characters and still fits the 56 minimum.
             s1 = zFormatStr.sString(Traducs.Traducs.Traduc(6051), 25, zFormatStr.TipoAlineado.Izquierda)
-            s2 = zFormatStr.sDecimal(nToG1, zFormatStr.TipoDecimales.Cifras, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            s2 = zFormatStr.sDecimal(nToG1, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             impresion.EscribirTexto(s1 & " " & s2)
             s1 = zFormatStr.sString(Traducs.Traducs.Traduc(6180), 25, zFormatStr.TipoAlineado.Izquierda)
-            s2 = zFormatStr.sDecimal(nToG2, zFormatStr.TipoDecimales.Valor, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            s2 = zFormatStr.sDecimal(nToG2, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             impresion.EscribirTexto(s1 & " " & s2)
             s1 = zFormatStr.sString(Traducs.Traducs.Traduc(6181), 25, zFormatStr.TipoAlineado.Izquierda)
-            s2 = zFormatStr.sDecimal(nToG3, zFormatStr.TipoDecimales.Valor, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+            s2 = zFormatStr.sDecimal(nToG3, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
             impresion.EscribirTexto(s1 & " " & s2)
 
             impresion.EscribirTexto(trabajo.Ralla)

@@ -131,7 +131,7 @@ Partial Public Class SalesReports3
                     ini.EscribirTexto(v.Ralla)
                     imp = CapaUtil.zFormatStr.sDecimal(ventasRow.Numerico5, 0, 0, True, False, 3, 0)
 
-                    unidades = DepartmentLookup.aied(ventasRow.Numerico5, True)
+                    unidades = DepartmentLookup.ObtenerDescripcion(ventasRow.Numerico5, True)
                     importe = CapaUtil.zFormatStr.sString(unidades, 30, 0)
                     ini.EscribirTexto(imp & " " & unidades)
                     ini.EscribirTexto(sw & "    " & Traduc(3529) & "  " & Traduc(3370))
@@ -157,7 +157,7 @@ Partial Public Class SalesReports3
                     ImpInter = 0
                     ini.EscribirTexto(v.Ralla)
                     imp = CapaUtil.zFormatStr.sDecimal(ventasRow.Numerico5, 0, 0, True, False, 3, 0)
-                    unidades = DepartmentLookup.aied(ventasRow.Numerico5, True)
+                    unidades = DepartmentLookup.ObtenerDescripcion(ventasRow.Numerico5, True)
                     ini.EscribirTexto(imp & " " & unidades)
                     ini.EscribirTexto(sw & "    " & Traduc(3529) & "  " & Traduc(3370))
                     ini.EscribirTexto(v.Ralla)

@@ -140,9 +140,9 @@ Partial Public Class SalesReports3
                         ' Escribir linea
                         Cadena1 = zFormatStr.sString(CABs.Cadena2, 18, zFormatStr.TipoAlineado.Izquierda)
                         Cadena2 = zFormatStr.sString(CABs.Cadena4, 22, zFormatStr.TipoAlineado.Izquierda)
-                        Cadena3 = zFormatStr.sDecimal(CABs.Numerico4, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                        Cadena3 = zFormatStr.sDecimal(CABs.Numerico4, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                         Dim cadenaum As String
-                        cadenaum = zFormatStr.sDecimal(CABs.Numerico6, zFormatStr.TipoDecimales.Entero_Sin_Separador_Miles, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
+                        cadenaum = zFormatStr.sDecimal(CABs.Numerico6, zFormatStr.TipoDecimales.Basico, 0, True, False, 3, zFormatStr.TipoAlineado.Izquierda)
                         ' 18 + 22 + 8 + 3 characters plus three spaces make 54, inside the
                         ' 56-character minimum.
                         oS.EscribirTexto(Cadena1 + " " + Cadena2 + " " + Cadena3 + " " + cadenaum)
@@ -151,7 +151,7 @@ Partial Public Class SalesReports3
                     End If
                 Next
                 oS.EscribirTexto(VarTrabajo.Ralla)
-                Cadena1 = zFormatStr.sDecimal(ImporteTotal, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False,
+                Cadena1 = zFormatStr.sDecimal(ImporteTotal, zFormatStr.TipoDecimales.Basico, 2, True, False,
                                                 10, zFormatStr.TipoAlineado.Derecha)
                 oS.EscribirTexto(Traduc(1384) + Cadena1)
                 oS.EscribirTexto(VarTrabajo.Ralla)
@@ -166,17 +166,17 @@ Partial Public Class SalesReports3
                 For Each CAB2s In azfv
                     If CAB2s.Terminal = a_Terminales(k) Then
                         ' Escribir linea
-                        Cadena1 = zFormatStr.sDecimal(CAB2s.Numerico1, zFormatStr.TipoDecimales.Entero_Sin_Separador_Miles, 0, True, False, 2,
+                        Cadena1 = zFormatStr.sDecimal(CAB2s.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2,
                                                       zFormatStr.TipoAlineado.Izquierda)
                         Cadena2 = zFormatStr.sString(CAB2s.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
-                        Cadena3 = zFormatStr.sDecimal(CAB2s.Numerico2, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 10,
+                        Cadena3 = zFormatStr.sDecimal(CAB2s.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10,
                                                       zFormatStr.TipoAlineado.Derecha)
                         oS.EscribirTexto(Cadena1 + " " + Cadena2 + "  " + Cadena3)
                         ImporteTotal = ImporteTotal + CAB2s.Numerico2
                     End If
                 Next CAB2s
                 oS.EscribirTexto(" ")
-                Cadena1 = zFormatStr.sDecimal(ImporteTotal, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 10,
+                Cadena1 = zFormatStr.sDecimal(ImporteTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 10,
                                                 zFormatStr.TipoAlineado.Derecha)
                 oS.EscribirTexto("TOTAL " & Space(17) & " " + Cadena1)
                 oS.EscribirTexto(VarTrabajo.Ralla)

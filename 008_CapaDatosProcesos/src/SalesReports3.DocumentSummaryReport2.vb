@@ -110,13 +110,13 @@ Partial Public Class SalesReports3
                         ValorTotal = ValorImporte + ValorIva
                         ' Escribir linea
                         Cadena1 = zFormatStr.sString(CAB.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
-                        Cadena2 = zFormatStr.sDecimal(ValorImporte, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 7,
+                        Cadena2 = zFormatStr.sDecimal(ValorImporte, zFormatStr.TipoDecimales.Basico, 2, True, False, 7,
                                                       zFormatStr.TipoAlineado.Derecha)
-                        Cadena3 = zFormatStr.sDecimal(ValorIva, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 6,
+                        Cadena3 = zFormatStr.sDecimal(ValorIva, zFormatStr.TipoDecimales.Basico, 2, True, False, 6,
                                                       zFormatStr.TipoAlineado.Derecha)
-                        Cadena4 = zFormatStr.sDecimal(ValorTotal, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 9,
+                        Cadena4 = zFormatStr.sDecimal(ValorTotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 9,
                                                       zFormatStr.TipoAlineado.Derecha)
-                        Cadena5 = zFormatStr.sDecimal(CAB.Num_Impresiones, zFormatStr.TipoDecimales.Entero_Sin_Separador_Miles, 0,
+                        Cadena5 = zFormatStr.sDecimal(CAB.Num_Impresiones, zFormatStr.TipoDecimales.Basico, 0,
                                                       True, False, 0, zFormatStr.TipoAlineado.Derecha)
                         oS.EscribirTexto(Cadena1 + " " + Cadena2 + " " + Cadena3 + " " + Cadena4 + " " + Cadena5)
                         Sumatorio = Sumatorio + ValorImporte
@@ -130,9 +130,9 @@ Partial Public Class SalesReports3
                 Next
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 ' Escribir totales
-                Cadena1 = zFormatStr.sDecimal(Sumatorio, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                Cadena2 = zFormatStr.sDecimal(Sumatorio1, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                Cadena3 = zFormatStr.sDecimal(Sumatorio2, zFormatStr.TipoDecimales.Decimales_Precios, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Cadena1 = zFormatStr.sDecimal(Sumatorio, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Cadena2 = zFormatStr.sDecimal(Sumatorio1, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                Cadena3 = zFormatStr.sDecimal(Sumatorio2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 oS.EscribirTexto(Traduc(3777) + Cadena1 + " " + Cadena2 + " " + Cadena3)
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 oS.EscribirTexto(" ")

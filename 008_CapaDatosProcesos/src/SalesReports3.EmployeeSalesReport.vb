@@ -76,7 +76,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim strSQLGrupos As String = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                Dim strSQLGrupos As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
                 'Sino hay terminales, en ParametroDec hay 0 y por tanto no discrimina por ningún terminal.
                 If strSQLGrupos.Trim = "()" Then
                     strSQLGrupos = " (Documentos_Lineas.Terminal = 0) "
@@ -366,10 +366,10 @@ Partial Public Class SalesReports3
                     If EmpleadoAnterior > 0 Then
                         xImp.EscribirTexto(xvar.Ralla)
                         d1 = sString(Traduc(3777), Long_Desc, TipoAlineado.Izquierda)
-                        d2 = sDecimal(Unid_Tot_Emp, TipoDecimales.TresCifras, 3, True, False, 9, TipoAlineado.Derecha)
-                        d3 = sDecimal(TotSD_Tot_Emp, TipoDecimales.SeisCifras, 2, True, False, 8, TipoAlineado.Derecha)
-                        d4 = sDecimal(TotCD_Tot_Emp, TipoDecimales.SeisCifras, 2, True, False, 8, TipoAlineado.Derecha)
-                        d5 = sDecimal(PMC_Tot_Emp, TipoDecimales.SeisCifras, 2, True, False, 7, TipoAlineado.Derecha)
+                        d2 = sDecimal(Unid_Tot_Emp, TipoDecimales.Basico, 3, True, False, 9, TipoAlineado.Derecha)
+                        d3 = sDecimal(TotSD_Tot_Emp, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
+                        d4 = sDecimal(TotCD_Tot_Emp, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
+                        d5 = sDecimal(PMC_Tot_Emp, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
                         xImp.EscribirTexto(d1 + " " + d2 + " " + d3 + " " + d4 + " " + d5)
                         Unid_Tot_Emp = 0
                         TotSD_Tot_Emp = 0
@@ -387,10 +387,10 @@ Partial Public Class SalesReports3
                 End If
                 EmpleadoAnterior = RowD.Numerico1
                 d1 = sString(RowD.Cadena2, Long_Desc, TipoAlineado.Izquierda)
-                d2 = sDecimal(RowD.Numerico2, TipoDecimales.TresCifras, 3, True, False, 9, TipoAlineado.Derecha)
-                d3 = sDecimal(RowD.Numerico3, TipoDecimales.SeisCifras, 2, True, False, 8, TipoAlineado.Derecha)
-                d4 = sDecimal(RowD.Numerico4, TipoDecimales.SeisCifras, 2, True, False, 8, TipoAlineado.Derecha)
-                d5 = sDecimal(RowD.Numerico8, TipoDecimales.SeisCifras, 2, True, False, 7, TipoAlineado.Derecha)
+                d2 = sDecimal(RowD.Numerico2, TipoDecimales.Basico, 3, True, False, 9, TipoAlineado.Derecha)
+                d3 = sDecimal(RowD.Numerico3, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
+                d4 = sDecimal(RowD.Numerico4, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
+                d5 = sDecimal(RowD.Numerico8, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
                 xImp.EscribirTexto(d1 + " " + d2 + " " + d3 + " " + d4 + " " + d5)
                 Unid_Tot = Unid_Tot + RowD.Numerico2
                 TotSD_Tot = TotSD_Tot + RowD.Numerico3
@@ -408,10 +408,10 @@ Partial Public Class SalesReports3
             If EmpleadoAnterior > 0 Then
                 xImp.EscribirTexto(xvar.Ralla)
                 d1 = sString(Traduc(3777), Long_Desc, TipoAlineado.Izquierda)
-                d2 = sDecimal(Unid_Tot_Emp, TipoDecimales.TresCifras, 3, True, False, 9, TipoAlineado.Derecha)
-                d3 = sDecimal(TotSD_Tot_Emp, TipoDecimales.SeisCifras, 2, True, False, 8, TipoAlineado.Derecha)
-                d4 = sDecimal(TotCD_Tot_Emp, TipoDecimales.SeisCifras, 2, True, False, 8, TipoAlineado.Derecha)
-                d5 = sDecimal(PMC_Tot_Emp, TipoDecimales.SeisCifras, 2, True, False, 7, TipoAlineado.Derecha)
+                d2 = sDecimal(Unid_Tot_Emp, TipoDecimales.Basico, 3, True, False, 9, TipoAlineado.Derecha)
+                d3 = sDecimal(TotSD_Tot_Emp, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
+                d4 = sDecimal(TotCD_Tot_Emp, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
+                d5 = sDecimal(PMC_Tot_Emp, TipoDecimales.Basico, 2, True, False, 7, TipoAlineado.Derecha)
                 xImp.EscribirTexto(d1 + " " + d2 + " " + d3 + " " + d4 + " " + d5)
                 Unid_Tot_Emp = 0
                 TotSD_Tot_Emp = 0
@@ -423,16 +423,16 @@ Partial Public Class SalesReports3
             ' The label width plus its space plus the value width is 24 + 1 + 11 = 36, so the
             ' grand totals line up with the four fixed columns.
             d1 = sString(Traduc(6051), 24, TipoAlineado.Izquierda)
-            d2 = sDecimal(Unid_Tot, TipoDecimales.TresCifras, 3, True, False, 11, TipoAlineado.Derecha)
+            d2 = sDecimal(Unid_Tot, TipoDecimales.Basico, 3, True, False, 11, TipoAlineado.Derecha)
             xImp.EscribirTexto(d1 + " " + d2)
             d1 = sString(Traduc(6052), 24, TipoAlineado.Izquierda)
-            d2 = sDecimal(TotSD_Tot, TipoDecimales.SeisCifras, 2, True, False, 11, TipoAlineado.Derecha)
+            d2 = sDecimal(TotSD_Tot, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
             xImp.EscribirTexto(d1 + " " + d2)
             d1 = sString(Traduc(6053), 24, TipoAlineado.Izquierda)
-            d2 = sDecimal(TotCD_Tot, TipoDecimales.SeisCifras, 2, True, False, 11, TipoAlineado.Derecha)
+            d2 = sDecimal(TotCD_Tot, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
             xImp.EscribirTexto(d1 + " " + d2)
             d1 = sString(Traduc(13865), 24, TipoAlineado.Izquierda)
-            d2 = sDecimal(PMC_Tot, TipoDecimales.SeisCifras, 2, True, False, 11, TipoAlineado.Derecha)
+            d2 = sDecimal(PMC_Tot, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
             xImp.EscribirTexto(d1 + " " + d2)
             xImp.EscribirTexto(xvar.Ralla)
             d1 = sString(Traduc(5900), xvar.Ancho, TipoAlineado.Centro)

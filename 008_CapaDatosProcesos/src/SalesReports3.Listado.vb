@@ -40,7 +40,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim sGrupos As String = GroupFilterBuilder.ObtenerFiltroGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim sGrupos As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If sGrupos.Trim = "()" Then sGrupos = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     sWhere = sGrupos & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")
@@ -282,7 +282,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim sGrupos As String = GroupFilterBuilder.ObtenerFiltroGrupos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim sGrupos As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If sGrupos.Trim = "()" Then sGrupos = " (Terminal = 0) "
                 If ParametroSQL("Turno") = "'T'" Then
                     sWhere = sGrupos & "AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")

@@ -102,11 +102,11 @@ Partial Public Class SalesReports3
                         PtotalIva = RowGrout.Importe_IVA1 + RowGrout.Importe_IVA2 + RowGrout.Importe_IVA3 + RowGrout.Importe_IVA4 + RowGrout.Importe_IVA5
                         Ptotaltotal = Ptotal + PtotalIva
                         Cadena = zFormatStr.sString(RowGrout.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
-                        Linea = zFormatStr.sDecimal(Ptotal, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
-                        Accion = zFormatStr.sDecimal(PtotalIva, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
-                        innodocs = zFormatStr.sDecimal(Ptotaltotal, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
-                        Resultado = zFormatStr.sDecimal(RowGrout.Num_Impresiones, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
-                        FormaPago = zFormatStr.sDecimal(RowGrout.Primera_FormaPago, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 2, zFormatStr.TipoAlineado.Derecha)
+                        Linea = zFormatStr.sDecimal(Ptotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
+                        Accion = zFormatStr.sDecimal(PtotalIva, zFormatStr.TipoDecimales.Basico, 2, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                        innodocs = zFormatStr.sDecimal(Ptotaltotal, zFormatStr.TipoDecimales.Basico, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
+                        Resultado = zFormatStr.sDecimal(RowGrout.Num_Impresiones, zFormatStr.TipoDecimales.Basico, 0, True, False, 1, zFormatStr.TipoAlineado.Derecha)
+                        FormaPago = zFormatStr.sDecimal(RowGrout.Primera_FormaPago, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Derecha)
                         Imp.EscribirTexto(Cadena & " " & Linea & " " & Accion & " " & innodocs & " " & Resultado & " " & FormaPago)
                         Totaldtoimporte = Totaldtoimporte + Ptotal
                         Totaldtoporciva = Totaldtoporciva + PtotalIva
@@ -115,9 +115,9 @@ Partial Public Class SalesReports3
                 Next
                 Imp.EscribirTexto(Vt.Ralla)
 
-                Cadena = zFormatStr.sDecimal(Totaldtoimporte, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                Accion = zFormatStr.sDecimal(Totaldtoporciva, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                innodocs = zFormatStr.sDecimal(Totaldtoporcentaje, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Cadena = zFormatStr.sDecimal(Totaldtoimporte, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Accion = zFormatStr.sDecimal(Totaldtoporciva, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                innodocs = zFormatStr.sDecimal(Totaldtoporcentaje, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(3777) & Cadena & " " & Accion & " " & innodocs)
 
                 Imp.EscribirTexto(Vt.Ralla)
@@ -129,9 +129,9 @@ Partial Public Class SalesReports3
 
                 For Each IvaRow In DtIvas
                     If IvaRow.Terminal = Terminales(iteTerMin) Then
-                        Cadena = zFormatStr.sDecimal(IvaRow.Numerico1, zFormatStr.TipoDecimales.TresDecimalesFijos, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
-                        Accion = zFormatStr.sDecimal(IvaRow.Numerico2, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
-                        innodocs = zFormatStr.sDecimal(IvaRow.Numerico3, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Cadena = zFormatStr.sDecimal(IvaRow.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
+                        Accion = zFormatStr.sDecimal(IvaRow.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        innodocs = zFormatStr.sDecimal(IvaRow.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Imp.EscribirTexto(Cadena & "    " & Accion & "     " & innodocs)
                     End If
                 Next
@@ -148,14 +148,14 @@ Partial Public Class SalesReports3
                 Importe2 = 0
                 For Each FpRow In DtFps
                     If FpRow.Terminal = Terminales(iteTerMin) Then
-                        Cadena = zFormatStr.sDecimal(FpRow.Numerico1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
+                        Cadena = zFormatStr.sDecimal(FpRow.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         Accion = zFormatStr.sString(FpRow.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
                         If FpRow.NumericoInt1 = 0 Then
                             innodocs = "    "
                         Else
-                            innodocs = zFormatStr.sDecimal(FpRow.NumericoInt1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                            innodocs = zFormatStr.sDecimal(FpRow.NumericoInt1, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
                         End If
-                        Resultado = zFormatStr.sDecimal(FpRow.Numerico2, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                        Resultado = zFormatStr.sDecimal(FpRow.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                         Imp.EscribirTexto(Cadena & " " & Accion & " " & innodocs & " " & Resultado)
                         Accion2 = Accion2 + FpRow.NumericoInt1
                         Importe2 = Importe2 + FpRow.Numerico2
@@ -166,9 +166,9 @@ Partial Public Class SalesReports3
                 If Accion2 = 0 Then
                     Cadena = "    "
                 Else
-                    Cadena = zFormatStr.sDecimal(Accion2, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
+                    Cadena = zFormatStr.sDecimal(Accion2, zFormatStr.TipoDecimales.Basico, 0, True, False, 4, zFormatStr.TipoAlineado.Derecha)
                 End If
-                Accion = zFormatStr.sDecimal(Importe2, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
+                Accion = zFormatStr.sDecimal(Importe2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(3777) & Space(17) & " " & Cadena & " " & Accion)
                 Imp.EscribirTexto(Vt.Ralla)
                 Imp.EscribirTexto(" ")
@@ -241,7 +241,7 @@ Partial Public Class SalesReports3
 
             If Me.ParametroSQL("OpcionListar") = "'G'" Then
                 Dim FiltroSQLTerminales As String
-                FiltroSQLTerminales = GroupFilterBuilder.BuildGroupFilter(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+                FiltroSQLTerminales = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(Me.ParametroDec("TerminalInicial"), Me.ParametroDec("TerminalFinal"), "Documentos_Lineas.")
 
                 If FiltroSQLTerminales.Trim = "()" Then
                     FiltroSQLTerminales = " (Documentos_Lineas.Terminal = 0) "

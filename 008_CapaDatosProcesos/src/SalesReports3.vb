@@ -54,7 +54,7 @@ Partial Public Class SalesReports3
 			End If
 
 			If ParametroSQL("OpcionListar") = "'G'" Then
-				Dim NumerosGruposdeTerminales As String = GroupFilterBuilder.TerminalesDelGrupo(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+				Dim NumerosGruposdeTerminales As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
 				If NumerosGruposdeTerminales.Trim = "()" Then
 					NumerosGruposdeTerminales = " (Terminal = 0) "
@@ -270,7 +270,7 @@ Partial Public Class SalesReports3
 
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
-					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.sinDecimales, , True, , 6, TipoAlineado.Izquierda)
+					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.Basico, , True, , 6, TipoAlineado.Izquierda)
 					Textos2 = sString(EmployeeMaintenance.CompanyNameResolver(FilaCabecera.Empleado_Cierre), 30)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 
@@ -290,8 +290,8 @@ Partial Public Class SalesReports3
 					' This list also includes the code-100 difference row created in GenerarDatos.
 					For Each FilaD In Me.DsImpuestosAcumuladosFp
 						If FilaD.Terminal = ContrTerm Then
-							Textos = sDecimal(FilaD.NumericoInt1, TipoDecimales.sinDecimales, , True, , 5, TipoAlineado.Derecha)
-							Textos2 = sDecimal(FilaD.Numerico1, TipoDecimales.sinDecimales, 0, True, False, 2, TipoAlineado.Izquierda)
+							Textos = sDecimal(FilaD.NumericoInt1, TipoDecimales.Basico, , True, , 5, TipoAlineado.Derecha)
+							Textos2 = sDecimal(FilaD.Numerico1, TipoDecimales.Basico, 0, True, False, 2, TipoAlineado.Izquierda)
 							Textos3 = sString(FilaD.Cadena1, 15, TipoAlineado.Izquierda)
 							Textos4 = sDecimal(FilaD.Numerico2, 6, 2, True, False, 10, TipoAlineado.Derecha)
 							Imp.EscribirTexto("(" & Textos & ")" + " " + Textos2 + " " + Textos3 + " " + Textos4)
@@ -302,7 +302,7 @@ Partial Public Class SalesReports3
 
 
 					Textos = sString(Traducs.Traducs.Traduc(5898), 20, TipoAlineado.Izquierda)
-					Textos2 = sDecimal(Contador, TipoDecimales.sinDecimales, , True, , 10, TipoAlineado.Derecha)
+					Textos2 = sDecimal(Contador, TipoDecimales.Basico, , True, , 10, TipoAlineado.Derecha)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 
 					Textos = sString(Traducs.Traducs.Traduc(5899), 20, TipoAlineado.Izquierda)
@@ -320,7 +320,7 @@ Partial Public Class SalesReports3
 
 					Imp.EscribirTexto(VarTrabajo.Ralla)
 
-					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.sinDecimales, , True, , 6, TipoAlineado.Izquierda)
+					Textos = sDecimal(FilaCabecera.Empleado_Cierre, TipoDecimales.Basico, , True, , 6, TipoAlineado.Izquierda)
 					Textos2 = sString(EmployeeMaintenance.CompanyNameResolver(FilaCabecera.Empleado_Cierre), 30, TipoAlineado.Izquierda)
 					Imp.EscribirTexto(Textos & " " & Textos2)
 					Imp.EscribirTexto(VarTrabajo.Ralla)
@@ -330,8 +330,8 @@ Partial Public Class SalesReports3
 				End If
 
 				Textos = sString(FilaCabecera.Numero_Documento, 18, TipoAlineado.Izquierda)
-				Textos2 = sFecha(FilaCabecera.Fecha, TipoFecha.dd_mm_yy, , 10, TipoAlineado.Derecha)
-				Textos3 = sFecha(FilaCabecera.Hora_Cierre, TipoFecha.minutos_segundos, , 5, TipoAlineado.Izquierda)
+				Textos2 = sFecha(FilaCabecera.Fecha, TipoFecha.SoloFecha, , 10, TipoAlineado.Derecha)
+				Textos3 = sFecha(FilaCabecera.Hora_Cierre, TipoFecha.SoloMinSec, , 5, TipoAlineado.Izquierda)
 				Textos4 = sDecimal(FilaCabecera.Total_Con_Propina, 6, 2, True, False, 9, TipoAlineado.Derecha)
 				Imp.EscribirTexto(Textos + " " + Textos2 + " " + Textos3 + " " + Textos4)
 				Contador += 1
@@ -348,8 +348,8 @@ Partial Public Class SalesReports3
 
 				For Each FilaD In DsImpuestosAcumuladosFp
 					If FilaD.Terminal = ContrTerm Then
-						Textos = sDecimal(FilaD.NumericoInt1, TipoDecimales.sinDecimales, , True, , 5, TipoAlineado.Derecha)
-						Textos2 = sDecimal(FilaD.Numerico1, TipoDecimales.sinDecimales, , True, , 2, TipoAlineado.Izquierda)
+						Textos = sDecimal(FilaD.NumericoInt1, TipoDecimales.Basico, , True, , 5, TipoAlineado.Derecha)
+						Textos2 = sDecimal(FilaD.Numerico1, TipoDecimales.Basico, , True, , 2, TipoAlineado.Izquierda)
 						Textos3 = sString(FilaD.Cadena1, 15, TipoAlineado.Izquierda)
 						Textos4 = sDecimal(FilaD.Numerico2, 6, 2, True, False, 10, TipoAlineado.Derecha)
 						Imp.EscribirTexto("(" & Textos & ")" + " " + Textos2 + " " + Textos3 + " " + Textos4)
@@ -360,7 +360,7 @@ Partial Public Class SalesReports3
 
 
 				Textos = sString(Traducs.Traducs.Traduc(5898), 20, TipoAlineado.Izquierda)
-				Textos2 = sDecimal(Contador, TipoDecimales.sinDecimales, , True, , 10, TipoAlineado.Derecha)
+				Textos2 = sDecimal(Contador, TipoDecimales.Basico, , True, , 10, TipoAlineado.Derecha)
 				Imp.EscribirTexto(Textos & " " & Textos2)
 
 				Textos = sString(Traducs.Traducs.Traduc(5899), 20, TipoAlineado.Izquierda)

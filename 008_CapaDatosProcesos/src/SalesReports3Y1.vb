@@ -138,10 +138,10 @@ Partial Public Class SalesReports3
                 For Each iY In azcw.Select("", "Cadena2")
 
                     iCad1 = zFormatStr.sString(iY.Cadena1, lcadena, zFormatStr.TipoAlineado.Izquierda)
-                    iCad2 = zFormatStr.sDecimal(iY.Numerico1, zFormatStr.TipoDecimales.DosDecimales, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
-                    iCad3 = zFormatStr.sDecimal(iY.Numerico2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                    iCad2 = zFormatStr.sDecimal(iY.Numerico1, zFormatStr.TipoDecimales.Basico, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
+                    iCad3 = zFormatStr.sDecimal(iY.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                     iCad4 = zFormatStr.sString(iY.Cadena2, 18, zFormatStr.TipoAlineado.Izquierda)
-                    iCad5 = zFormatStr.sDecimal(iY.Numerico4, zFormatStr.TipoDecimales.SinDecimales, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
+                    iCad5 = zFormatStr.sDecimal(iY.Numerico4, zFormatStr.TipoDecimales.Basico, 0, True, False, 6, zFormatStr.TipoAlineado.Derecha)
 
                     impresion.EscribirTexto(iCad1 & " " & iCad2 & " " & iCad3 & " " & iCad4 & " " & iCad5)
 
@@ -156,10 +156,10 @@ Partial Public Class SalesReports3
                 ' The total lines use wider 11-character amounts than the 8-character detail
                 ' columns, so large sums still fit.
                 iCad1 = zFormatStr.sString(Traducs.Traducs.Traduc(5986), 20, zFormatStr.TipoAlineado.Izquierda)
-                iCad2 = zFormatStr.sDecimal(iTot1, zFormatStr.TipoDecimales.DosDecimales, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                iCad2 = zFormatStr.sDecimal(iTot1, zFormatStr.TipoDecimales.Basico, 3, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 impresion.EscribirTexto(iCad1 & " " & iCad2)
                 iCad1 = zFormatStr.sString(Traducs.Traducs.Traduc(5899), 20, zFormatStr.TipoAlineado.Izquierda)
-                iCad2 = zFormatStr.sDecimal(iTot2, zFormatStr.TipoDecimales.SeisDecimales, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
+                iCad2 = zFormatStr.sDecimal(iTot2, zFormatStr.TipoDecimales.Basico, 2, True, False, 11, zFormatStr.TipoAlineado.Derecha)
                 impresion.EscribirTexto(iCad1 & " " & iCad2)
                 impresion.EscribirTexto(.Ralla)
 
@@ -225,7 +225,7 @@ Partial Public Class SalesReports3
             Dim strWhereTerminal As String
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                strWhereTerminal = GroupFilterBuilder.agzf(CDec(Me.ParametroDec("TerminalInicial")), CDec(Me.ParametroDec("TerminalFinal")), "")
+                strWhereTerminal = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(CDec(Me.ParametroDec("TerminalInicial")), CDec(Me.ParametroDec("TerminalFinal")), "")
 
                 If strWhereTerminal.Trim = "()" Then strWhereTerminal = " (Terminal = 0) "
 

@@ -261,18 +261,18 @@ Partial Public Class SettingsSeeder
 
 
                 'Inicializar la numeración de los informes
-                lcNumInf.azyr(0, False)
-                lcNumInf.azyr(1, False)
-                lcNumInf.azyr(2, False)
-                lcNumInf.azyr(3, False)
-                lcNumInf.azyr(4, False)
-                lcNumInf.azyr(5, False)
-                lcNumInf.azyr(6, False)
-                lcNumInf.azyr(7, False)
-                lcNumInf.azyr(8, False)
-                lcNumInf.azyr(9, False)
-                lcNumInf.azyr(10, False)
-                lcNumInf.azyr(11, False)
+                lcNumInf.SetOption(0, False)
+                lcNumInf.SetOption(1, False)
+                lcNumInf.SetOption(2, False)
+                lcNumInf.SetOption(3, False)
+                lcNumInf.SetOption(4, False)
+                lcNumInf.SetOption(5, False)
+                lcNumInf.SetOption(6, False)
+                lcNumInf.SetOption(7, False)
+                lcNumInf.SetOption(8, False)
+                lcNumInf.SetOption(9, False)
+                lcNumInf.SetOption(10, False)
+                lcNumInf.SetOption(11, False)
 
                 .NuevaNumeracionInformes = lcNumInf.Label
                 ' lcNumInfConfig gets no azyr calls, so its Label is taken from the object as
@@ -465,15 +465,15 @@ Partial Public Class SettingsSeeder
 
                 ' Permission positions run from 1 to 9, while the report numbering starts at 0.
                 ' All of them are set before Label is read below.
-                lcNuevoPermisos.azyr(1, False)
-                lcNuevoPermisos.azyr(2, False)
-                lcNuevoPermisos.azyr(3, False)
-                lcNuevoPermisos.azyr(4, False)
-                lcNuevoPermisos.azyr(5, False)
-                lcNuevoPermisos.azyr(6, False)
-                lcNuevoPermisos.azyr(7, False)
-                lcNuevoPermisos.azyr(8, False)
-                lcNuevoPermisos.azyr(9, False)
+                lcNuevoPermisos.SetOption(1, False)
+                lcNuevoPermisos.SetOption(2, False)
+                lcNuevoPermisos.SetOption(3, False)
+                lcNuevoPermisos.SetOption(4, False)
+                lcNuevoPermisos.SetOption(5, False)
+                lcNuevoPermisos.SetOption(6, False)
+                lcNuevoPermisos.SetOption(7, False)
+                lcNuevoPermisos.SetOption(8, False)
+                lcNuevoPermisos.SetOption(9, False)
 
                 .NuevosPermisos = lcNuevoPermisos.Label
 

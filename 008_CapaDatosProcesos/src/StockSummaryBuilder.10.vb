@@ -190,7 +190,7 @@ Partial Public Class StockSummaryBuilder
                 strFamDepto = FamilyLookup.aiim(CodFam)
             Else
                 CodFam = FilaMinMax.Cod_Depto_Venta
-                strFamDepto = DepartmentLookup.aied(CodFam, True)
+                strFamDepto = DepartmentLookup.ObtenerDescripcion(CodFam, True)
             End If
 
             ' Example: article 1234 with D1 2, D2 15, D3 0 gives "0000000001234" & "002" & "015" &

@@ -163,7 +163,7 @@ Partial Public Class SyleNexPublisher
             Dim latitude As Double = CDbl(_profileLoader.vcb.Latitud)
             Dim longitude As Double = CDbl(_profileLoader.vcb.Longitud)
             Dim allowedRadius As Integer = CInt(_profileLoader.vcb.RadioPermitido)
-            Dim invoiceMailDesign As CapaUtil.ClsDisenyosEmailHtml = CapaUtil.ClsDisenyosEmailHtml.CrearGeneradorMailParaImpresion(CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo.EmailFacturaSyleNex)
+            Dim invoiceMailDesign As CapaUtil.ClsDisenyosEmailHtml = CapaUtil.ClsDisenyosEmailHtml.CrearGeneradorMailParaImpresion(CapaUtil.zModImpresionDeclaracions.enumMascaraNombreDisenyo.ENVIODOCUMENTOHTML)
             ' Invoices are offered to diners only when the terminal has billing configuration and
             ' the invoice email design file exists on disk.
             Dim canSendInvoices As Boolean = BillingConfigHelper.akvb(CDec(_terminalId)) IsNot Nothing AndAlso IO.File.Exists(invoiceMailDesign.RutaDisenyo)

@@ -7,6 +7,18 @@ Public Class SyncOptionsA
     ''' Only zero is defined, and zero is also the default of any unassigned value.
     ''' </summary>
     Public Enum SyncOptionsAKind As Integer
-        SyncOptionsAKindZero = 0
+        Config = 0
     End Enum
+
+    Public Sub New()
+        Buffer = New String("0"c, MaxItems).ToCharArray
+    End Sub
+
+    Protected Overrides Function IndexOf(ByVal bit As SyncOptionsAKind) As Integer
+        Return CInt(bit)
+    End Function
+
+    Protected Overrides Function ItemAt(ByVal bit As Integer) As SyncOptionsAKind
+        Return CType(bit, SyncOptionsAKind)
+    End Function
 End Class

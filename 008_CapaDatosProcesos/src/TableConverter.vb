@@ -513,7 +513,7 @@ Partial Public Class TableConverter
                 ' fConversionDatosTraspasoACabSerieDepartamentoYOptimizacionSQLs also writes
                 ' NuevaNumeracionInformes. Whichever of the two runs later decides the final
                 ' value.
-                ClsNum.AbrirConfig(SyncOptionsB.SyncOptionsBKind.Varios, False)
+                ClsNum.SetOption(SyncOptionsB.SyncOptionsBKind.Varios, False)
                 Instancia.ItemString(rowReg, "NuevaNumeracionInformes", "") = ClsNum.Label
             Next
         End If
@@ -880,12 +880,12 @@ Partial Public Class TableConverter
             '9		FR
             '72		AL    AN
             Dim TiposDoc As New Dictionary(Of String, ModTiposTpv.TiposDocumento) From {
-                {"TB", ModTiposTpv.TiposDocumento.Ticket},
-                {"TM", ModTiposTpv.TiposDocumento.Factura},
-                {"FM", ModTiposTpv.TiposDocumento.Factura},
-                {"FA", ModTiposTpv.TiposDocumento.FacturaAlbaran},
-                {"FR", ModTiposTpv.TiposDocumento.Rectificativa},
-                {"AL", ModTiposTpv.TiposDocumento.Rectificativa}
+                {"TB", ModTiposTpv.TiposDocumento.TicketBarra},
+                {"TM", ModTiposTpv.TiposDocumento.TicketMesa},
+                {"FM", ModTiposTpv.TiposDocumento.FacturaMesa},
+                {"FA", ModTiposTpv.TiposDocumento.FacturaDeAlbaran},
+                {"FR", ModTiposTpv.TiposDocumento.FacturaRectificativa},
+                {"AL", ModTiposTpv.TiposDocumento.Albaran}
             }
 
             ' A Num_Documento with "-" gets an empty series and number 0. Otherwise the two
@@ -922,13 +922,13 @@ Partial Public Class TableConverter
             Dim InfoDataConfAuto As New SyncOptionsC
             For Each rowReg As DataRow In Tabla.Select
 
-                InfoAutoconf.AbrirConfig(SyncOptionsD.SyncOptionsDKind.Caja_PeriodoAdicional, False)
-                InfoAutoconf.AbrirConfig(SyncOptionsD.SyncOptionsDKind.CierreTerminal_PeriodoAdicional, False)
-                InfoAutoconf.AbrirConfig(SyncOptionsD.SyncOptionsDKind.InformeStocks, False)
-                InfoAutoconf.AbrirConfig(SyncOptionsD.SyncOptionsDKind.InformesCentralGestion, False)
-                InfoAutoconf.AbrirConfig(SyncOptionsD.SyncOptionsDKind.InformesGestion, False)
-                InfoAutoconf.AbrirConfig(SyncOptionsD.SyncOptionsDKind.Trazabilidad, False)
-                InfoAutoconf.AbrirConfig(SyncOptionsD.SyncOptionsDKind.Varios, False)
+                InfoAutoconf.SetOption(SyncOptionsD.SyncOptionsDKind.Caja_PeriodoAdicional, False)
+                InfoAutoconf.SetOption(SyncOptionsD.SyncOptionsDKind.CierreTerminal_PeriodoAdicional, False)
+                InfoAutoconf.SetOption(SyncOptionsD.SyncOptionsDKind.InformeStocks, False)
+                InfoAutoconf.SetOption(SyncOptionsD.SyncOptionsDKind.InformesCentralGestion, False)
+                InfoAutoconf.SetOption(SyncOptionsD.SyncOptionsDKind.InformesGestion, False)
+                InfoAutoconf.SetOption(SyncOptionsD.SyncOptionsDKind.Trazabilidad, False)
+                InfoAutoconf.SetOption(SyncOptionsD.SyncOptionsDKind.Varios, False)
 
                 Instancia.ItemString(rowReg, "NuevosInformes") = InfoAutoconf.Label
 
@@ -941,7 +941,7 @@ Partial Public Class TableConverter
             Dim InfoDataConfAuto As New SyncOptionsC
             For Each rowReg As DataRow In Tabla.Select
 
-                InfoDataConfAuto.AbrirConfig(SyncOptionsC.SyncOptionsCKind.PermisosCamareros, False)
+                InfoDataConfAuto.SetOption(SyncOptionsC.SyncOptionsCKind.PermisosCamareros, False)
                 Instancia.ItemString(rowReg, "NuevosPermisos") = InfoAutoconf.Label
 
             Next
@@ -952,14 +952,14 @@ Partial Public Class TableConverter
             Dim Permisos As New SyncOptionsB
             Dim ConfInfor As New SyncOptionsA
             For Each rowReg As DataRow In Tabla.Select
-                Permisos.AbrirConfig(SyncOptionsB.SyncOptionsBKind.FacturasVenta, False)
-                Permisos.AbrirConfig(SyncOptionsB.SyncOptionsBKind.Agenda, False)
-                Permisos.AbrirConfig(SyncOptionsB.SyncOptionsBKind.FacturasCompra, False)
-                Permisos.AbrirConfig(SyncOptionsB.SyncOptionsBKind.VentasWEB, False)
-                Permisos.AbrirConfig(SyncOptionsB.SyncOptionsBKind.Packs, False)
-                Permisos.AbrirConfig(SyncOptionsB.SyncOptionsBKind.ConfiguracionTPV, False)
+                Permisos.SetOption(SyncOptionsB.SyncOptionsBKind.FacturasVenta, False)
+                Permisos.SetOption(SyncOptionsB.SyncOptionsBKind.Agenda, False)
+                Permisos.SetOption(SyncOptionsB.SyncOptionsBKind.FacturasCompra, False)
+                Permisos.SetOption(SyncOptionsB.SyncOptionsBKind.VentasWEB, False)
+                Permisos.SetOption(SyncOptionsB.SyncOptionsBKind.Packs, False)
+                Permisos.SetOption(SyncOptionsB.SyncOptionsBKind.ConfiguracionTPV, False)
                 Instancia.ItemString(rowReg, "NuevaNumeracionInformes") = Permisos.Label
-                ConfInfor.AbrirConfig(SyncOptionsA.SyncOptionsAKind.Config, False)
+                ConfInfor.SetOption(SyncOptionsA.SyncOptionsAKind.Config, False)
                 Instancia.ItemString(rowReg, "NuevaConfigInformes") = ConfInfor.Label
             Next
         End If
@@ -1185,7 +1185,7 @@ Partial Public Class TableConverter
                 For Each KDic2 As KeyValuePair(Of ModTiposTpv.TiposDocumento, String) In DT2
 
                     Dim fRowRec() As DataRow = Tabla.Select($"Terminal = {kDic} and Tipo = {CInt(KDic2.Key)}")
-                    If KDic2.Key = ModTiposTpv.TiposDocumento.Rectificativa Then
+                    If KDic2.Key = ModTiposTpv.TiposDocumento.FacturaRectificativa Then
                         For Each fRowReg As DataRow In fRowRec
                             'Damos nativa incluso a la rectificada
                             Instancia.shItemString(fRowReg, "Serie") = KDic2.Value
@@ -1230,7 +1230,7 @@ Partial Public Class TableConverter
                     Instancia.shItemString(FRowReg, "Serie") = fRecuperaSerie.SeriesCode
                 End If
 
-                If fTipoDocumento = ModTiposTpv.TiposDocumento.Rectificativa Then
+                If fTipoDocumento = ModTiposTpv.TiposDocumento.FacturaRectificativa Then
                     ' The rectified reference goes through the same resolver with the rectified
                     ' type, number and date. Any exception in this block is swallowed, and
                     ' Fra_Rectificada_Serie then keeps the value it had.
@@ -1472,7 +1472,7 @@ Partial Public Class TableConverter
             fTipoIva = shItemDecimal(rowTerminal, "IvaGeneral_IvaArticulo_FacturasMesas")
         End If
 
-        fSerieDoc = mapaSeries.Series(ModTiposTpv.TiposDocumento.Factura)
+        fSerieDoc = mapaSeries.Series(ModTiposTpv.TiposDocumento.FacturaMesa)
         rowSerie = dt_SeriesTpv.AddSeriesTpvRow(fSerieDoc.SeriesCode, fSerieDoc.SeriesPrefix, fSerieDoc.SeriesNumber,
                                                 shItemBoolean(rowTerminal, "Iva_Incluido_FacturasMesas"),
                                                 fIvaGeneralIvaArticulo, fTipoIva,
@@ -1488,7 +1488,7 @@ Partial Public Class TableConverter
                                                 shItemDecimal(rowTerminal, "Numeracion_Facturas"),
                                                 0D, False, "")
         AnyadirIvasPGCSerie(rowSerie, rowPGC, Terminal)
-        diSeries.Add(ModTiposTpv.TiposDocumento.Factura, rowSerie.Serie)
+        diSeries.Add(ModTiposTpv.TiposDocumento.FacturaMesa, rowSerie.Serie)
 
         ' Under ClienteRemesas no albaran or factura-albaran series is created, so diSeries gets
         ' no entry for those types.
@@ -1515,7 +1515,7 @@ Partial Public Class TableConverter
                 End If
             End If
 
-            fSerieDoc = mapaSeries.Series(ModTiposTpv.TiposDocumento.FacturaAlbaran)
+            fSerieDoc = mapaSeries.Series(ModTiposTpv.TiposDocumento.FacturaDeAlbaran)
             rowSerie = dt_SeriesTpv.AddSeriesTpvRow(fSerieDoc.SeriesCode, fSerieDoc.SeriesPrefix, fSerieDoc.SeriesNumber,
                                                     shItemBoolean(rowTerminal, "Iva_Incluido_FacturasMesas"),
                                                     fIvaGeneralIvaArticulo, fTipoIva,
@@ -1530,7 +1530,7 @@ Partial Public Class TableConverter
                                                     shItemDecimal(rowTerminal, "Numeracion_FacturasAlbaranes"),
                                                     0D, False, "")
             AnyadirIvasPGCSerie(rowSerie, rowPGC, Terminal)
-            diSeries.Add(ModTiposTpv.TiposDocumento.FacturaAlbaran, rowSerie.Serie)
+            diSeries.Add(ModTiposTpv.TiposDocumento.FacturaDeAlbaran, rowSerie.Serie)
             ' TipoMovimiento 2 is repointed when EnSalon_SiHayCliente is not 2 and either
             ' albaranes in tables or single-series invoices are allowed.
             If shItemDecimal(rowTerminal, "EnSalon_SiHayCliente") <> 2 And (shItemBoolean(rowTerminal, "Permitir_Albaran_EnMesas") Or shItemBoolean(rowTerminal, "Facturas_En_Una_Sola_Serie")) Then

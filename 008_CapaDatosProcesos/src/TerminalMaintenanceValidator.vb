@@ -86,9 +86,9 @@ Partial Public Class TerminalMaintenanceValidator
                 If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago" & i) Then    'Traducs.Traducs.Traduc(21887)= Formas de Pago
                     If DatosSerie(mTipoSerie) <> "" Then
                         mFP = DatosTerminal("Forma_Pago" & i)
-                        If PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> TiposFPEspeciales.EntregaCuenta AndAlso
-                           PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> TiposFPEspeciales.GiftCard AndAlso
-                           PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> TiposFPEspeciales.Propina Then
+                        If PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> ModTiposTpv.TiposFPEspeciales.EntregaCuenta AndAlso
+                           PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> ModTiposTpv.TiposFPEspeciales.TarjetaPrepago AndAlso
+                           PaymentFormNames.TipoDeFormaPagoEspecial(mFP) <> ModTiposTpv.TiposFPEspeciales.Propina Then
                             ActivaError("")
                         End If
                     End If
@@ -99,7 +99,7 @@ Partial Public Class TerminalMaintenanceValidator
             For i As Integer = 1 To 10
                 If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(22251), "Forma_Pago" & i) Then    'Traducs.Traducs.Traduc(22251) = FP de tarjeta con cuenta relacionada
                     mFP = DatosTerminal("Forma_Pago" & i)
-                    If PaymentFormNames.TipoDeFormaPagoEspecial(mFP) = TiposFPEspeciales.Tarjeta_ConCtaRelacionada Then
+                    If PaymentFormNames.TipoDeFormaPagoEspecial(mFP) = ModTiposTpv.TiposFPEspeciales.Tarjeta_ConCtaRelacionada Then
                         ActivaError("")
                     End If
                 End If
@@ -112,7 +112,7 @@ Partial Public Class TerminalMaintenanceValidator
             If DatosTerminal.FormaPago_ParaErrores <= 0 Then
                 MsgError = Traducs.Traducs.Traduc(4281)  '"Esta opcion está reservada, debe seleccionar una forma de pago" 4281
             Else
-                If PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.FormaPago_ParaErrores) <> TiposFPEspeciales.EntregaCuenta Then
+                If PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.FormaPago_ParaErrores) <> ModTiposTpv.TiposFPEspeciales.EntregaCuenta Then
                     MsgError = Traducs.Traducs.Traduc(4543)
                 End If
             End If
@@ -175,7 +175,7 @@ Partial Public Class TerminalMaintenanceValidator
 
         ' 0 means no card-direct payment; a positive code must be of type
         ' AplazarCobroDeudaTarjetas.
-        If Columna.ColumnName = "Forma_Pago_Directo_Tarjeta" AndAlso DatosTerminal.Forma_Pago_Directo_Tarjeta > 0 AndAlso PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago_Directo_Tarjeta) <> TiposFPEspeciales.AplazarCobroDeudaTarjetas Then
+        If Columna.ColumnName = "Forma_Pago_Directo_Tarjeta" AndAlso DatosTerminal.Forma_Pago_Directo_Tarjeta > 0 AndAlso PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago_Directo_Tarjeta) <> ModTiposTpv.TiposFPEspeciales.AplazarCobroDeudaTarjetas Then
             MsgError = Traducs.Traducs.Traduc(9029)  '9029 Esta forma de pago no es válida. Debe indicar forma de pago tipo tarjeta aplazada
         End If
         If PuedoValidar(Row, Columna, "XXXYYYZZZ", "Numero_Max_Repeticiones_TicFac", "Comentario_Repeticiones_TicFac") Then
@@ -396,37 +396,37 @@ Partial Public Class TerminalMaintenanceValidator
 
             If PuedoValidar(Registro, Columna, "[2]", "Serie", "TipoMovimiento") Then
                 If SeriesTerminalTpv.Serie.Trim <> "" Then
-                    Dim mtipoSerie As TipoSerieEnTerminal = SeriesTerminalTpv.TipoMovimiento
+                    Dim mtipoSerie As ModTiposTpv.TipoSerieEnTerminal = SeriesTerminalTpv.TipoMovimiento
                     Dim mFilaSerie As CapaDatos.DsSeriesTpv.SeriesTpvRow = FiscalRegistry.LeerSerieFiltrada(SeriesTerminalTpv.Serie)
                     Dim mFormaPago As Decimal = 0
 
-                    ' Only FP1_Contabilizada to FP10_Contabilizada pick a payment slot. Any other
+                    ' Only DesvioFormaPago1 to DesvioFormaPago10 pick a payment slot. Any other
                     ' movement type leaves mFormaPago at 0, and its special type is then looked up
                     ' for 0.
                     Select Case mtipoSerie
-                        Case TipoSerieEnTerminal.FP1_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago1
                             mFormaPago = DatosTerminal.Forma_Pago1
-                        Case TipoSerieEnTerminal.FP2_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago2
                             mFormaPago = DatosTerminal.Forma_Pago2
-                        Case TipoSerieEnTerminal.FP3_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago3
                             mFormaPago = DatosTerminal.Forma_Pago3
-                        Case TipoSerieEnTerminal.FP4_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago4
                             mFormaPago = DatosTerminal.Forma_Pago4
-                        Case TipoSerieEnTerminal.FP5_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago5
                             mFormaPago = DatosTerminal.Forma_Pago5
-                        Case TipoSerieEnTerminal.FP6_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago6
                             mFormaPago = DatosTerminal.Forma_Pago6
-                        Case TipoSerieEnTerminal.FP7_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago7
                             mFormaPago = DatosTerminal.Forma_Pago7
-                        Case TipoSerieEnTerminal.FP8_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago8
                             mFormaPago = DatosTerminal.Forma_Pago8
-                        Case TipoSerieEnTerminal.FP9_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago9
                             mFormaPago = DatosTerminal.Forma_Pago9
-                        Case TipoSerieEnTerminal.FP10_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago10
                             mFormaPago = DatosTerminal.Forma_Pago10
                     End Select
 
-                    Dim mTipo As TiposFPEspeciales = PaymentFormNames.TipoDeFormaPagoEspecial(mFormaPago)
+                    Dim mTipo As ModTiposTpv.TiposFPEspeciales = PaymentFormNames.TipoDeFormaPagoEspecial(mFormaPago)
                     Dim mMensajeValidacion As String = ""
                     ' Raised only when the validation returns False and also fills a message; a
                     ' False result with an empty message raises nothing.
@@ -446,117 +446,117 @@ Partial Public Class TerminalMaintenanceValidator
             ForzarLanzamientoCambioCabecera()
             Dim mserieActual As String = ""
             ' Applies from the series line the same rule the header applies to the Forma_Pago
-            ' slots: a series on FPn_Contabilizada requires Forma_Pago n to be of type
+            ' slots: a series on DesvioFormaPagon requires Forma_Pago n to be of type
             ' EntregaCuenta, GiftCard or Propina.
             If PuedoValidar(Registro, Traducs.Traducs.Traduc(21887), "Serie", "TipoMovimiento") Then   'Traducs.Traducs.Traduc(21887)= Formas de Pago)
                 mserieActual = SeriesTerminalTpv.Serie
-                Dim mTipoFP As TiposFPEspeciales
-                Dim mTipoSerieEnTerm As TipoSerieEnTerminal = SeriesTerminalTpv.TipoMovimiento
-                ' This range test relies on FP1_Contabilizada to FP10_Contabilizada being
+                Dim mTipoFP As ModTiposTpv.TiposFPEspeciales
+                Dim mTipoSerieEnTerm As ModTiposTpv.TipoSerieEnTerminal = SeriesTerminalTpv.TipoMovimiento
+                ' This range test relies on DesvioFormaPago1 to DesvioFormaPago10 being
                 ' consecutive values of TipoSerieEnTerminal; any other movement type skips the
                 ' check.
-                If mTipoSerieEnTerm >= TipoSerieEnTerminal.FP1_Contabilizada AndAlso
-                 mTipoSerieEnTerm <= TipoSerieEnTerminal.FP10_Contabilizada Then
+                If mTipoSerieEnTerm >= ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago1 AndAlso
+                 mTipoSerieEnTerm <= ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago10 Then
 
                     Select Case mTipoSerieEnTerm
-                        Case TipoSerieEnTerminal.FP1_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago1
                             ' mserieActual is not trimmed here, unlike the Serie tests above, so a
                             ' Serie made only of blanks still triggers this check.
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago1") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago1)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP2_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago2
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago2") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago2)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP3_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago3
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago3") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago3)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP4_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago4
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago4") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago4)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP5_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago5
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago5") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago5)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP6_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago6
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago6") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago6)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP7_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago7
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago7") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago7)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP8_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago8
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago8") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago8)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP9_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago9
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago9") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago9)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If
                             End If
-                        Case TipoSerieEnTerminal.FP10_Contabilizada
+                        Case ModTiposTpv.TipoSerieEnTerminal.DesvioFormaPago10
                             If PuedoValidar(DatosTerminal, Traducs.Traducs.Traduc(21887), "Forma_Pago10") AndAlso mserieActual <> "" Then
                                 mTipoFP = PaymentFormNames.TipoDeFormaPagoEspecial(DatosTerminal.Forma_Pago10)
-                                If Not (mTipoFP = TiposFPEspeciales.EntregaCuenta OrElse
-                                        mTipoFP = TiposFPEspeciales.GiftCard OrElse
-                                        mTipoFP = TiposFPEspeciales.Propina) Then
+                                If Not (mTipoFP = ModTiposTpv.TiposFPEspeciales.EntregaCuenta OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.TarjetaPrepago OrElse
+                                        mTipoFP = ModTiposTpv.TiposFPEspeciales.Propina) Then
                                     ActivaError("")
                                     ForzarLanzamientoCambioCabecera()
                                 End If

@@ -58,7 +58,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim StFiltroTerminales As String = GroupFilterBuilder.RangoGruposTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim StFiltroTerminales As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' Same fallback as for the terminal list when no terminal group is selected.
                 If StFiltroTerminales.Trim = "()" Then
                     StFiltroTerminales = " (Terminal = 0) "

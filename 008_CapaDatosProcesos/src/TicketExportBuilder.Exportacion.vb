@@ -63,7 +63,7 @@ Partial Public Class TicketExportBuilder
 		dsAux = New DataSet("Tickets Barra")
 		If cp.TB Then
 			Dim WhereCab2 As String, WhereLin2 As String
-			Dim TipoDoc As TiposDocumento = TiposDocumento.Ticket
+			Dim TipoDoc As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.TicketBarra
 			WhereCab2 = WhereCab & String.Format(" AND Documentos_Cabecera.Tipo = {0}", CInt(TipoDoc))
 			WhereLin2 = WhereLin & String.Format(" AND Documentos_Lineas.Tipo = {0}", CInt(TipoDoc))
 			TiposDoc.Add(TipoDoc)
@@ -150,7 +150,7 @@ Partial Public Class TicketExportBuilder
 		dsAux = New DataSet("Facturas Albaranes")
 		If cp.FA Then
 			Dim WhereCab2 As String, WhereLin2 As String
-			Dim TipoDoc As TiposDocumento = TiposDocumento.Factura
+			Dim TipoDoc As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.FacturaMesa
 			WhereCab2 = WhereCab & String.Format(" AND Documentos_Cabecera.Tipo = {0}", CInt(TipoDoc))
 			WhereLin2 = WhereLin & String.Format(" AND Documentos_Lineas.Tipo = {0}", CInt(TipoDoc))
 			TiposDoc.Add(TipoDoc)
@@ -188,7 +188,7 @@ Partial Public Class TicketExportBuilder
 		dsAux = New DataSet("Facturas Rectificativas")
 		If cp.FR Then
 			Dim WhereCab2 As String, WhereLin2 As String
-			Dim TipoDoc As TiposDocumento = TiposDocumento.FacturaRectificativa
+			Dim TipoDoc As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.FacturaRectificativa
 			WhereCab2 = WhereCab & String.Format(" AND Documentos_Cabecera.Tipo = {0}", CInt(TipoDoc))
 			WhereLin2 = WhereLin & String.Format(" AND Documentos_Lineas.Tipo = {0}", CInt(TipoDoc))
 			TiposDoc.Add(TipoDoc)
@@ -226,7 +226,7 @@ Partial Public Class TicketExportBuilder
 		dsAux = New DataSet("Albaranes")
 		If cp.AL Then
 			Dim WhereCab2 As String, WhereLin2 As String
-			Dim TipoDoc As TiposDocumento = TiposDocumento.Albaran
+			Dim TipoDoc As ModTiposTpv.TiposDocumento = ModTiposTpv.TiposDocumento.Albaran
 			WhereCab2 = WhereCab & String.Format(" AND Documentos_Cabecera.Tipo = {0}", CInt(TipoDoc))
 			WhereLin2 = WhereLin & String.Format(" AND Documentos_Lineas.Tipo = {0}", CInt(TipoDoc))
 			TiposDoc.Add(TipoDoc)

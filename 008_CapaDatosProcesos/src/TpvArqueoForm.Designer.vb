@@ -217,9 +217,9 @@ Partial Public Class TpvArqueoForm
         Me.ButtonNextHeader.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNextHeader.ConHover = True
         Me.ButtonNextHeader.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNextHeader.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Flat
+        Me.ButtonNextHeader.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonNextHeader.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNextHeader.Icono = CapaRecursos.BotonNaranja.IconoBoton.Dos
+        Me.ButtonNextHeader.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.ButtonNextHeader.Image = Nothing
         Me.ButtonNextHeader.Location = New System.Drawing.Point(465, 279)
         Me.ButtonNextHeader.Name = "SigCabe"
@@ -246,9 +246,9 @@ Partial Public Class TpvArqueoForm
         Me.ButtonPrevHeader.BackColor = System.Drawing.Color.Transparent
         Me.ButtonPrevHeader.ConHover = True
         Me.ButtonPrevHeader.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonPrevHeader.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Flat
+        Me.ButtonPrevHeader.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ButtonPrevHeader.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonPrevHeader.Icono = CapaRecursos.BotonNaranja.IconoBoton.Uno
+        Me.ButtonPrevHeader.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.ButtonPrevHeader.Image = Nothing
         Me.ButtonPrevHeader.Location = New System.Drawing.Point(465, 3)
         Me.ButtonPrevHeader.Name = "AntCabe"
@@ -313,7 +313,7 @@ Partial Public Class TpvArqueoForm
         Me.ButtonModifyDeposit.TabIndex = 82
         Me.ButtonModifyDeposit.Text = "Modificar Depósito"
         Me.ButtonModifyDeposit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonModifyDeposit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ButtonModifyDeposit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Funcion1
         '
@@ -331,7 +331,7 @@ Partial Public Class TpvArqueoForm
         Me.ButtonExit.TabIndex = 81
         Me.ButtonExit.Text = "Salir"
         Me.ButtonExit.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ButtonExit.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Funcion2
         '
@@ -349,7 +349,7 @@ Partial Public Class TpvArqueoForm
         Me.ButtonHelp.TabIndex = 80
         Me.ButtonHelp.Text = "Ayuda"
         Me.ButtonHelp.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonHelp.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ButtonHelp.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Funcion3
         '
@@ -367,7 +367,7 @@ Partial Public Class TpvArqueoForm
         Me.ButtonDrawer.TabIndex = 79
         Me.ButtonDrawer.Text = "Cajón"
         Me.ButtonDrawer.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonDrawer.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ButtonDrawer.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Funcion4
         '
@@ -385,7 +385,7 @@ Partial Public Class TpvArqueoForm
         Me.ButtonSaveCount.TabIndex = 78
         Me.ButtonSaveCount.Text = "Grabar Arqueo"
         Me.ButtonSaveCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonSaveCount.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ButtonSaveCount.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Funcion5
         '
@@ -403,7 +403,7 @@ Partial Public Class TpvArqueoForm
         Me.ButtonSimpleCount.TabIndex = 77
         Me.ButtonSimpleCount.Text = "Arqueo Simple"
         Me.ButtonSimpleCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonSimpleCount.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ButtonSimpleCount.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Funcion6
         '
@@ -421,7 +421,7 @@ Partial Public Class TpvArqueoForm
         Me.ButtonGeneralCount.TabIndex = 76
         Me.ButtonGeneralCount.Text = "Arqueo General"
         Me.ButtonGeneralCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonGeneralCount.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ButtonGeneralCount.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Funcion7
         '
@@ -439,7 +439,7 @@ Partial Public Class TpvArqueoForm
         Me.ButtonBlindCount.TabIndex = 75
         Me.ButtonBlindCount.Text = "Arqueo  Ciego"
         Me.ButtonBlindCount.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonBlindCount.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ButtonBlindCount.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Panel4
         '
@@ -478,7 +478,7 @@ Partial Public Class TpvArqueoForm
         Me.CashTotal.Text = "5,00"
         Me.CashTotal.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.CashTotal.Value = CType(5, Decimal)
-        Me.CashTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Total
+        Me.CashTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.CashTotal.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label7
@@ -503,7 +503,7 @@ Partial Public Class TpvArqueoForm
         Me.DepositTotal.TabIndex = 1
         Me.DepositTotal.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.DepositTotal.Value = Nothing
-        Me.DepositTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Total
+        Me.DepositTotal.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.DepositTotal.VerFechaLimite = New Date(CType(0, Long))
         '
         'Label9
@@ -533,9 +533,9 @@ Partial Public Class TpvArqueoForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Atractivo
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redondo
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(523, 52)
         Me.Calculator.MargenDer = CType(3, Byte)

@@ -57,7 +57,7 @@ Partial Class TpvReadingsEmployeesForm
         Me.ExitButton.TabIndex = 24
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonVolver
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'LastLinePanel
         '
@@ -99,7 +99,7 @@ Partial Class TpvReadingsEmployeesForm
         Me.LastLineAmountLabel.Text = "24,99 €"
         Me.LastLineAmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LastLineAmountLabel.Value = New Decimal(New Integer() {2499, 0, 0, 131072})
-        Me.LastLineAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.DosDecimales
+        Me.LastLineAmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.LastLineAmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.LastLineAmountLabel.VerMoneda = True
         '
@@ -114,7 +114,7 @@ Partial Class TpvReadingsEmployeesForm
         Me.LastLineUnitsLabel.Text = "5,000"
         Me.LastLineUnitsLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.LastLineUnitsLabel.Value = New Decimal(New Integer() {5000, 0, 0, 196608})
-        Me.LastLineUnitsLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.TresDecimales
+        Me.LastLineUnitsLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.UdsVenta
         Me.LastLineUnitsLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'LastLineDescLabel

@@ -52,7 +52,7 @@ Public Class TransfersCommand
         ta_as.Fill(dsAlmacenes, sCampos_AlmA, sTabla_AlmA, sWhere_AlmA, "", False, True, "")
 
         If dsAlmacenes.Rows.Count <= 0 Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201700, String.Format(Traducs.Traducs.Traduc(20635), codAlmA))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201700, String.Format(Traducs.Traducs.Traduc(20635), codAlmA))
             Exit Sub
         End If
 
@@ -65,7 +65,7 @@ Public Class TransfersCommand
         ta_as.Fill(dsAlmacenes, sCampos_AlmDe, sTabla_AlmDe, sWhere_AlmDe, "", False, True, "")
 
         If dsAlmacenes.Rows.Count <= 0 Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201701, String.Format(Traducs.Traducs.Traduc(20636), codAlmDe))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201701, String.Format(Traducs.Traducs.Traduc(20636), codAlmDe))
             Exit Sub
         End If
 
@@ -82,7 +82,7 @@ Public Class TransfersCommand
         ta_mt.Fill(dsMotivosTraspaso, sCampos_Mot, sTabla_Mot, sWhere_Mot, "", False, True, "")
 
         If dsMotivosTraspaso.Rows.Count <= 0 Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201702, String.Format(Traducs.Traducs.Traduc(20637), codTraspaso))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201702, String.Format(Traducs.Traducs.Traduc(20637), codTraspaso))
             Exit Sub
         End If
 
@@ -100,7 +100,7 @@ Public Class TransfersCommand
         If dsArticulo.Rows.Count <= 0 Then
             ' Uses the same message text as the regularization command; only the code, 201703,
             ' differs.
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201703, String.Format(Traducs.Traducs.Traduc(16263), id_art))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201703, String.Format(Traducs.Traducs.Traduc(16263), id_art))
             Exit Sub
         End If
         ' Only the first returned row is read.
@@ -143,9 +143,9 @@ Public Class TransfersCommand
 
         ' One failing slot adds all three errors, 201705 to 201707, each with its own label.
         If error_1 Or error_2 Or error_3 Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201705, String.Format(Traducs.Traducs.Traduc(20628), sD1))
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201706, String.Format(Traducs.Traducs.Traduc(20629), sD2))
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201707, String.Format(Traducs.Traducs.Traduc(20630), sD3))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201705, String.Format(Traducs.Traducs.Traduc(20628), sD1))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201706, String.Format(Traducs.Traducs.Traduc(20629), sD2))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201707, String.Format(Traducs.Traducs.Traduc(20630), sD3))
             Exit Sub
         End If
 
@@ -179,7 +179,7 @@ Public Class TransfersCommand
                     ' label.
                     id_definicionTyC_1 = CType(dsArticulos_TyC_Definicion.Rows.Item(0), CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow).IdLinea
                 Else
-                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201708, String.Format(Traducs.Traducs.Traduc(20631), sD1, id_art, row_art.Descripcion))
+                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201708, String.Format(Traducs.Traducs.Traduc(20631), sD1, id_art, row_art.Descripcion))
                     Exit Sub
                 End If
             Else
@@ -196,7 +196,7 @@ Public Class TransfersCommand
                 If dsArticulos_TyC_Definicion.Rows.Count > 0 Then
                     id_definicionTyC_2 = CType(dsArticulos_TyC_Definicion.Rows.Item(0), CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow).IdLinea
                 Else
-                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201709, String.Format(Traducs.Traducs.Traduc(20632), sD2, id_art, row_art.Descripcion))
+                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201709, String.Format(Traducs.Traducs.Traduc(20632), sD2, id_art, row_art.Descripcion))
                     Exit Sub
                 End If
             Else
@@ -213,7 +213,7 @@ Public Class TransfersCommand
                 If dsArticulos_TyC_Definicion.Rows.Count > 0 Then
                     id_definicionTyC_3 = CType(dsArticulos_TyC_Definicion.Rows.Item(0), CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow).IdLinea
                 Else
-                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201710, String.Format(Traducs.Traducs.Traduc(20633), sD3, id_art, row_art.Descripcion))
+                    ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201710, String.Format(Traducs.Traducs.Traduc(20633), sD3, id_art, row_art.Descripcion))
                     Exit Sub
                 End If
             Else
@@ -223,7 +223,7 @@ Public Class TransfersCommand
             ' Any active slot without a match exited above, so this fires only when the matched
             ' rows carry IdLinea 0.
             If id_definicionTyC_1 = 0 And id_definicionTyC_2 = 0 And id_definicionTyC_3 = 0 Then
-                ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201711, String.Format(Traducs.Traducs.Traduc(20634), id_art, row_art.Descripcion))
+                ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201711, String.Format(Traducs.Traducs.Traduc(20634), id_art, row_art.Descripcion))
                 Exit Sub
             End If
 
@@ -232,14 +232,14 @@ Public Class TransfersCommand
 
         'if the DateTransfer field is not a date contained within the range between the minimum and maximum SQL server date, send an error message.
         If pInputParam.DateTransfer < CapaUtil.zSQL.FechaMinima OrElse pInputParam.DateTransfer > CapaUtil.zSQL.FechaMaxima Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201712, Traducs.Traducs.Traduc(16264))
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201712, Traducs.Traducs.Traduc(16264))
             Exit Sub
         End If
 
         ' An empty return means success. Any other text is passed back as error 201713.
         Dim sError As String = WarehouseTransfer.SaveTransfer(pInputParam, id_definicionTyC_1, id_definicionTyC_2, id_definicionTyC_3, _there_is_definitions_and_it_is_a_TyC_art)
         If sError <> "" Then
-            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode._201713, sError)
+            ErrorMessages.AddError(pOutputParam.ErrorMessage, ErrorMessages.ErrorCode.RegistroUsosTerminal_201713, sError)
             Exit Sub
         End If
 

@@ -77,7 +77,7 @@ Partial Class VatSummaryForm
 		Me.GroupedAllDocumentsButton.BackColor = System.Drawing.Color.Transparent
 		Me.GroupedAllDocumentsButton.ConHover = True
 		Me.GroupedAllDocumentsButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.GroupedAllDocumentsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Metro_Flecha_Negra
+		Me.GroupedAllDocumentsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.GroupedAllDocumentsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.GroupedAllDocumentsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.GroupedAllDocumentsButton.Image = Nothing
@@ -108,7 +108,7 @@ Partial Class VatSummaryForm
 		Me.ExitButton.ConHover = True
 		Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Alt_Delete
+		Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
 		Me.ExitButton.Image = Nothing
 		Me.ExitButton.Location = New System.Drawing.Point(112, 21)
 		Me.ExitButton.Name = "Salir"
@@ -117,7 +117,7 @@ Partial Class VatSummaryForm
 		Me.ExitButton.TabIndex = 41
 		Me.ExitButton.Text = "Salir"
 		Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Botón_Delete
+		Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
 		'
 		'HelpButton
 		'
@@ -126,7 +126,7 @@ Partial Class VatSummaryForm
 		Me.HelpButton.ConHover = True
 		Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.F1
+		Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
 		Me.HelpButton.Image = Nothing
 		Me.HelpButton.Location = New System.Drawing.Point(436, 21)
 		Me.HelpButton.Name = "Ayuda"
@@ -136,7 +136,7 @@ Partial Class VatSummaryForm
 		Me.HelpButton.Tag = "6"
 		Me.HelpButton.Text = "Ayuda"
 		Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Botón_F1
+		Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
 		'
 		'CorrectiveInvoicesButton
 		'
@@ -144,7 +144,7 @@ Partial Class VatSummaryForm
 		Me.CorrectiveInvoicesButton.BackColor = System.Drawing.Color.Transparent
 		Me.CorrectiveInvoicesButton.ConHover = True
 		Me.CorrectiveInvoicesButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.CorrectiveInvoicesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Metro_Flecha_Negra
+		Me.CorrectiveInvoicesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.CorrectiveInvoicesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.CorrectiveInvoicesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.CorrectiveInvoicesButton.Image = Nothing
@@ -164,7 +164,7 @@ Partial Class VatSummaryForm
 		Me.GroupedTablesButton.BackColor = System.Drawing.Color.Transparent
 		Me.GroupedTablesButton.ConHover = True
 		Me.GroupedTablesButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.GroupedTablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Metro_Flecha_Negra
+		Me.GroupedTablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.GroupedTablesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.GroupedTablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.GroupedTablesButton.Image = Nothing
@@ -184,7 +184,7 @@ Partial Class VatSummaryForm
 		Me.GroupedBarButton.BackColor = System.Drawing.Color.Transparent
 		Me.GroupedBarButton.ConHover = True
 		Me.GroupedBarButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.GroupedBarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Metro_Flecha_Negra
+		Me.GroupedBarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.GroupedBarButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.GroupedBarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.GroupedBarButton.Image = Nothing
@@ -204,7 +204,7 @@ Partial Class VatSummaryForm
 		Me.DeliveryNotesButton.BackColor = System.Drawing.Color.Transparent
 		Me.DeliveryNotesButton.ConHover = True
 		Me.DeliveryNotesButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.DeliveryNotesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Metro_Flecha_Negra
+		Me.DeliveryNotesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.DeliveryNotesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.DeliveryNotesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.DeliveryNotesButton.Image = Nothing
@@ -224,7 +224,7 @@ Partial Class VatSummaryForm
 		Me.GeneralTablesButton.BackColor = System.Drawing.Color.Transparent
 		Me.GeneralTablesButton.ConHover = True
 		Me.GeneralTablesButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.GeneralTablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Metro_Flecha_Negra
+		Me.GeneralTablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.GeneralTablesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.GeneralTablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.GeneralTablesButton.Image = Nothing
@@ -244,7 +244,7 @@ Partial Class VatSummaryForm
 		Me.GeneralBarButton.BackColor = System.Drawing.Color.Transparent
 		Me.GeneralBarButton.ConHover = True
 		Me.GeneralBarButton.DialogResult = System.Windows.Forms.DialogResult.None
-		Me.GeneralBarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Metro_Flecha_Negra
+		Me.GeneralBarButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
 		Me.GeneralBarButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.GeneralBarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
 		Me.GeneralBarButton.Image = Nothing
@@ -291,7 +291,7 @@ Partial Class VatSummaryForm
 		Me.CancelButton.ConHover = True
 		Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Alt_Canc
+		Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
 		Me.CancelButton.Image = Nothing
 		Me.CancelButton.Location = New System.Drawing.Point(59, 21)
 		Me.CancelButton.Name = "Cancelar"
@@ -300,7 +300,7 @@ Partial Class VatSummaryForm
 		Me.CancelButton.TabIndex = 6
 		Me.CancelButton.Text = "Cancelar"
 		Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Botón_Cancelar
+		Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
 		'
 		'AcceptButton
 		'
@@ -309,7 +309,7 @@ Partial Class VatSummaryForm
 		Me.AcceptButton.ConHover = True
 		Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
 		Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-		Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Alt_Ok
+		Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
 		Me.AcceptButton.Image = Nothing
 		Me.AcceptButton.Location = New System.Drawing.Point(541, 21)
 		Me.AcceptButton.Name = "Aceptar"
@@ -318,7 +318,7 @@ Partial Class VatSummaryForm
 		Me.AcceptButton.TabIndex = 5
 		Me.AcceptButton.Text = "Aceptar"
 		Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-		Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Botón_OK
+		Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
 		'
 		'BrowseButton
 		'
@@ -342,7 +342,7 @@ Partial Class VatSummaryForm
 		Me.RuptureAmountBox.Size = New System.Drawing.Size(103, 27)
 		Me.RuptureAmountBox.TabIndex = 3
 		Me.RuptureAmountBox.Value = Nothing
-		Me.RuptureAmountBox.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+		Me.RuptureAmountBox.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
 		Me.RuptureAmountBox.VerFechaLimite = New Date(CType(0, Long))
 		'
 		'GroupLimitLabel
@@ -371,10 +371,10 @@ Partial Class VatSummaryForm
 		Me.CalculatorControl.ColorBaseRestyling = System.Drawing.Color.Empty
 		Me.CalculatorControl.ColorTexto = System.Drawing.Color.Empty
 		Me.CalculatorControl.EnabledTeclas = True
-		Me.CalculatorControl.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Litle
-		Me.CalculatorControl.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Metro_Flecha_Negra
+		Me.CalculatorControl.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+		Me.CalculatorControl.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
 		Me.CalculatorControl.ForeColorPantalla = System.Drawing.Color.White
-		Me.CalculatorControl.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Normal
+		Me.CalculatorControl.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
 		Me.CalculatorControl.LabCal = ""
 		Me.CalculatorControl.Location = New System.Drawing.Point(522, 15)
 		Me.CalculatorControl.MargenDer = CType(3, Short)

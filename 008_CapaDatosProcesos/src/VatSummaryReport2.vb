@@ -74,7 +74,7 @@ Partial Public Class SalesReports3
             End If
 
             If ParametroSQL("OpcionListar") = "'G'" Then
-                Dim FiltroTerminales As String = GroupFilterBuilder.GenerarFiltroGastos(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+                Dim FiltroTerminales As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
                 ' Same empty-result handling as for the terminal list.
                 If FiltroTerminales.Trim = "()" Then
@@ -560,16 +560,16 @@ Partial Public Class SalesReports3
                 ' TablaGeneral rows come in day order, so each date is printed once, above that
                 ' day's lines.
                 If MiFila.Fecha <> UltimoDia Then
-                    TextoImp = CapaUtil.zFormatStr.sFecha(MiFila.Fecha, CapaUtil.zFormatStr.TipoFecha.slash, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                    TextoImp = CapaUtil.zFormatStr.sFecha(MiFila.Fecha, CapaUtil.zFormatStr.TipoFecha.SoloFecha, Nothing, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     ImpGral.EscribirTexto(TextoImp)
                 End If
 
-                StrBase = CapaUtil.zFormatStr.sDecimal(MiFila.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrCuota = CapaUtil.zFormatStr.sDecimal(MiFila.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrTotal = CapaUtil.zFormatStr.sDecimal(MiFila.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrBase = CapaUtil.zFormatStr.sDecimal(MiFila.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrCuota = CapaUtil.zFormatStr.sDecimal(MiFila.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrTotal = CapaUtil.zFormatStr.sDecimal(MiFila.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 ' The last column is Numerico1 + Numerico3. For example, 100.00 and 21.00 print
                 ' 121.00.
-                Texto = CapaUtil.zFormatStr.sDecimal(MiFila.Numerico1 + MiFila.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                Texto = CapaUtil.zFormatStr.sDecimal(MiFila.Numerico1 + MiFila.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 ImpGral.EscribirTexto(StrBase & " " & StrCuota & " " & StrTotal & " " & Texto)
 
@@ -587,9 +587,9 @@ Partial Public Class SalesReports3
             'imprimo los totales
             Dim TotalCuota As Decimal = BasePer1 + CuotaPer1
 
-            StrBase = CapaUtil.zFormatStr.sDecimal(BasePer1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-            StrCuota = CapaUtil.zFormatStr.sDecimal(CuotaPer1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-            StrTotal = CapaUtil.zFormatStr.sDecimal(TotalCuota, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            StrBase = CapaUtil.zFormatStr.sDecimal(BasePer1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            StrCuota = CapaUtil.zFormatStr.sDecimal(CuotaPer1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 9, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+            StrTotal = CapaUtil.zFormatStr.sDecimal(TotalCuota, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
             ' Seven spaces replace the 5-wide middle column and its two separators. Both layouts
             ' then have 10 + 1 + 5 + 1 = 17 characters before the third column, so the totals line
@@ -605,9 +605,9 @@ Partial Public Class SalesReports3
 
             For Each FilaIva As DsInformes.IvaRow In TablaIva
 
-                StrTotal = CapaUtil.zFormatStr.sDecimal(FilaIva.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Tasa, 2, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
-                StrBase = CapaUtil.zFormatStr.sDecimal(FilaIva.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
-                StrCuota = CapaUtil.zFormatStr.sDecimal(FilaIva.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrTotal = CapaUtil.zFormatStr.sDecimal(FilaIva.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 5, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                StrBase = CapaUtil.zFormatStr.sDecimal(FilaIva.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
+                StrCuota = CapaUtil.zFormatStr.sDecimal(FilaIva.Numerico3, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
 
                 ImpGral.EscribirTexto(StrTotal & "    " & StrBase & "     " & StrCuota)
 

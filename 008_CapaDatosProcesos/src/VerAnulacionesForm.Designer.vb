@@ -159,7 +159,7 @@ Partial Class VerAnulacionesForm
         Me.BotonAntLineasAux.BackColor = System.Drawing.Color.Transparent
         Me.BotonAntLineasAux.ConHover = True
         Me.BotonAntLineasAux.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BotonAntLineasAux.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PredefinidoBlanco
+        Me.BotonAntLineasAux.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.BotonAntLineasAux.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BotonAntLineasAux.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.BotonAntLineasAux.Image = Nothing
@@ -178,7 +178,7 @@ Partial Class VerAnulacionesForm
         Me.BotonSigLineasAux.BackColor = System.Drawing.Color.Transparent
         Me.BotonSigLineasAux.ConHover = True
         Me.BotonSigLineasAux.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BotonSigLineasAux.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PredefinidoBlanco
+        Me.BotonSigLineasAux.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.BotonSigLineasAux.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BotonSigLineasAux.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.BotonSigLineasAux.Image = Nothing
@@ -405,7 +405,7 @@ Partial Class VerAnulacionesForm
         Me.BotonAntLineas.BackColor = System.Drawing.Color.Transparent
         Me.BotonAntLineas.ConHover = True
         Me.BotonAntLineas.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BotonAntLineas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PredefinidoBlanco
+        Me.BotonAntLineas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.BotonAntLineas.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BotonAntLineas.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.BotonAntLineas.Image = Nothing
@@ -424,7 +424,7 @@ Partial Class VerAnulacionesForm
         Me.BotonSigLineas.BackColor = System.Drawing.Color.Transparent
         Me.BotonSigLineas.ConHover = True
         Me.BotonSigLineas.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BotonSigLineas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.PredefinidoBlanco
+        Me.BotonSigLineas.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.BotonSigLineas.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BotonSigLineas.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.BotonSigLineas.Image = Nothing

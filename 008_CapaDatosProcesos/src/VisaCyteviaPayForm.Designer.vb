@@ -72,7 +72,7 @@ Partial Class VisaCyteviaPayForm
         Me.AmountLabel.Text = "350,00 €"
         Me.AmountLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AmountLabel.Value = New Decimal(New Integer() {35000, 0, 0, 131072})
-        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Dos_decimales
+        Me.AmountLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AmountLabel.VerFechaLimite = New Date(CType(0, Long))
         Me.AmountLabel.VerMoneda = True
         '

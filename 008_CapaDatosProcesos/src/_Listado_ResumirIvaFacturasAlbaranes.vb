@@ -58,7 +58,7 @@ Partial Public Class IvaTerminalListing
         End If
 
         If ParametroSQL("OpcionListar") = "'G'" Then
-            Dim xRangoTerminales As String = GroupFilterBuilder.zRangoTerminalesGruposTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
+            Dim xRangoTerminales As String = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
 
             If xRangoTerminales.Trim = "()" Then
                 xRangoTerminales = " (Terminal = 0) "

@@ -115,7 +115,7 @@ Inherits ParameterListing
         Dim wpaggp As String
         If ParametroSQL("OpcionListar") = "'G'" Then
 
-            wpaggp = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+            wpaggp = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
             If wpaggp.Trim() = "()" Then
                 wpaggp = " (Documentos_Lineas.Terminal = 0) "
             End If
@@ -450,8 +450,8 @@ Inherits ParameterListing
             ' cPrecio carries the units (Numerico2, 3 decimals, width 9) and cUnidades the amount
             ' (Numerico1, 2 decimals, width 10). Changing either width breaks the 27-character sum
             ' used for nDe_car.
-            cPrecio = sDecimal(CliVoz.Numerico2, TipoDecimales.Dinero3d, 3, True, False, 9, TipoAlineado.Derecha)
-            cUnidades = sDecimal(CliVoz.Numerico1, TipoDecimales.Dinero, 2, True, False, 10, TipoAlineado.Derecha)
+            cPrecio = sDecimal(CliVoz.Numerico2, TipoDecimales.Basico, 3, True, False, 9, TipoAlineado.Derecha)
+            cUnidades = sDecimal(CliVoz.Numerico1, TipoDecimales.Basico, 2, True, False, 10, TipoAlineado.Derecha)
 
             ImpresionG.EscribirTexto(Concepto & " " & c12 & " " & cPrecio & " " & cUnidades)
 
@@ -469,7 +469,7 @@ Inherits ParameterListing
         'igualar a con los mismos anchos que la linea
         Concepto = sString(Traduc(5986), 20, TipoAlineado.Izquierda)
         ' Totals use 20 + 1 + 11 = 32 characters, whatever Ancho is.
-        cPrecio = sDecimal(TotalUnid, TipoDecimales.Dinero3d, 3, True, False, 11, TipoAlineado.Derecha)
+        cPrecio = sDecimal(TotalUnid, TipoDecimales.Basico, 3, True, False, 11, TipoAlineado.Derecha)
 
         ImpresionG.EscribirTexto(Concepto & " " & cPrecio)
 
@@ -477,7 +477,7 @@ Inherits ParameterListing
         '   Imprimimos los totales
 
         Concepto = sString(Traduc(5899), 20, TipoAlineado.Izquierda)
-        cPrecio = sDecimal(TotalImpo, TipoDecimales.Dinero, 2, True, False, 11, TipoAlineado.Derecha)
+        cPrecio = sDecimal(TotalImpo, TipoDecimales.Basico, 2, True, False, 11, TipoAlineado.Derecha)
 
         ImpresionG.EscribirTexto(Concepto & " " & cPrecio)
 
@@ -591,7 +591,7 @@ Inherits ParameterListing
         Dim wpaggp As String
         If ParametroSQL("OpcionListar") = "'G'" Then
 
-            wpaggp = GroupFilterBuilder.agzf(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
+            wpaggp = GroupFilterBuilder.ObtenerFiltroGrupoTerminales(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "Documentos_Lineas.")
             If wpaggp.Trim() = "()" Then
                 wpaggp = " (Documentos_Lineas.Terminal = 0) "
             End If

@@ -63,7 +63,7 @@ Public Class ArticleSalesReport2
         Dim unid_art As Decimal
         Dim tot_art As Decimal
         Dim base_imp As Decimal
-        Dim lin_Obj As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.sinredondeo)
+        Dim lin_Obj As New CapaUtil.zClsDinero(CapaUtil.zDecimales.TipoRedondeo.CalculoPreciso)
         Dim conta As Integer
 
         'GESTION

@@ -84,6 +84,19 @@ Public Class ModTiposTpv
         FacturaRectificativa = 5
         TicketMesa = 6
         Indistinto = 0
+        ' Kinds the sales screens (008) tell apart from the ones above.
+        FacturaSimplificada = 7
+        FacturaAutomatica = 8
+        TicketRegalo = 9
+        TicketCero = 10
+        RegistroCaja = 11
+        Encargo = 12
+        Transferencia = 13
+        Pedidos = 14
+        Pickings = 15
+        UltimoMomento = 16
+        Devolucion = 17
+        TicketARectificar = 18
     End Enum
     ''' <summary>
     ''' Codes are not contiguous. The payment-method diversions follow 100 + n, so DesvioFormaPago7
@@ -114,6 +127,23 @@ Public Class ModTiposTpv
         DesvioFormaPago8 = 108
         DesvioFormaPago9 = 109
         DesvioFormaPago10 = 110
+        ' Series kinds 008's TerminalSeriesCatalog also lists.
+        Facturas_z = 20
+        Labels = 21
+        Labels_MD = 22
+        Regularizaciones = 23
+        OMI_OP = 24
+        OMI_OM = 25
+        OMI_TA = 26
+        OMC_OP = 27
+        OMC_OM = 28
+        OMC_TA = 29
+        Lolas = 30
+        ProformaVenta = 31
+        Nota_Provee_GRE = 32
+        Nota_Provee_FAC = 33
+        Nota_Provee_CASHG = 34
+        NotaArqueo = 35
     End Enum
     <System.ComponentModel.DefaultValue(0)>
     Public Enum TipoLineaIdioma As Short
@@ -132,6 +162,7 @@ Public Class ModTiposTpv
         BarraMesas = 1
         SoloBarra = 2
         SoloMesas = 3
+        Tarifador = 4
     End Enum
     <System.ComponentModel.DefaultValue(1)>
     Public Enum ModosTrabajoIVA As Short
@@ -680,6 +711,7 @@ Public Class ModTiposTpv
         Albaran = 5
         TicketRegalo = 6
         FacturaDeAlbaran = 7
+        Factura = 8
     End Enum
     <System.ComponentModel.DefaultValue(1)>
     Public Enum TiposFPEspeciales As Short
@@ -698,6 +730,20 @@ Public Class ModTiposTpv
         PasarelaDePagoWeb = 13
         PasarelaDePagoEnAndroid = 14
         ObraVel = 15
+        ' Kinds the sales screens (008) check for.
+        PagoDiferido = 16
+        TarjetaManual = 17
+        TarjetaExterna = 18
+        Easypay = 19
+        Ecashd = 20
+        Dkv = 21
+        TerminalEci = 22
+        Pago_Financiado = 23
+        Pago_TarjetaCorteIngles = 24
+        EntregaCuenta = 25
+        Propina = 26
+        Tarjeta_ConCtaRelacionada = 27
+        AplazarCobroDeudaTarjetas = 28
     End Enum
     <System.ComponentModel.DefaultValue(0)>
     Public Enum TiposPeticionCambio As Short
@@ -730,6 +776,21 @@ Public Class ModTiposTpv
         Encargos
         Jalsavelnda
         PresupuestosTPV
+        ' Kinds the sales screens (008) tell apart from the ones above.
+        Domicilio
+        Recoger
+        Servir
+        nuecmApoyodeComandas
+        PreComanda
+        LineaTicketEsporadico
+        Interna
+        Intermedia
+        ' Kinds of kitchen sending (008's ServicioImpresionCocina).
+        Normal
+        Venta
+        AnularArticulosComanda
+        CambioMenu
+        GestionNecesidades
     End Enum
     <System.ComponentModel.DefaultValue(0)>
     Public Enum TiposBono As Integer
