@@ -231,4 +231,417 @@ Public Class AppConfiguration
 
 #End Region
 
+#Region " Licencia de la instalación "
+    ' The edition, sector, modules and options below come with the installation's licence, which
+    ' no file of this program holds or reads. Without a licence every one of these checks answers
+    ' False, and the demo limits (EsDemo) stay in force.
+    Public Shared Function AbonarPorRegalo() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function AddReturnsToSales() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function Administrador() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function AllowZeroPayment() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ArqueoConTarjeta() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ArqueoDetallado() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function CajasExternas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ClasificarProductoServicio() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ClienteRemesas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ComprobarEsSDO() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function DocumentTypesEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EmployeePromotionsEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsGestion() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsModoBonos() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsModoBonosMixto() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsModoCafeteria() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsModoDetallado() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsModoRestaurante() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsTipoImportacion() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsTipoMatriz() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function FacturacionActiva() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function GestionCentralActivo() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function Glovo() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function HasHomeDelivery() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function HasTpv() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function HayControlEntradas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsAccumulatedPackageEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsBasicEdition() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsCatDatabase() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsCustomerRecordsEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsDeliveryModuleEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsFleetModuleEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsFullManagementEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsHomeDeliveryActive() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsInvoiceIxverentionEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsLastMinutePackageEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsLeisureModuleEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsManagedPackageEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsManagementEdition() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsManagementEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsManagementMode() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsMobileManagementEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsNightClubEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsOneEdition() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsOrdersModuleEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsPackageFeatureEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsPublicRelationsEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsReplenishmentMode() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsScaleModuleEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsSdoOffersEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsSpaEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsStandardPackageEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsStoreDatabase() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsSupplementByProductOnly() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsSushiModuleEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsSyleNexEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsTpvEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsUnknownDatabase() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsUnknownOrCatDatabase() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function IsVoucherModuleEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function MotorPOSMenu_Activo() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function OfertasPorLinea() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function OtroFormatoPago() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function PropinaEnCobro() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function PropinaEnTicket() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ReturnPromptEnabled() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ReturnPromptRequired() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function SectorHosteleria() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function SectorPeluqueria() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function TieneFacturacion() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function TpvHostelero() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function UsaCamposClienteAlias() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function UsaCamposClientePoblacion() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function UsaMesas() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function UsaPerfilComentarios() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function UsarConfiguracionRemota() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function UsarMediosCobroAlternativos() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function UseStandardReportFormat() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function UsesCustomerAlias() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function ably() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function abnk() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function abnl() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function abnm() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function abnz() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function aboa() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function abod() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function aboe() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function abpl() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function abrs() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function abru() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function absg() As Boolean
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The demo limits (capped card, tables and supplements on handhelds) apply while no licence
+    ''' is installed, which is always here.
+    ''' </summary>
+    Public Shared Function absc() As Boolean
+        Return True
+    End Function
+#End Region
+
+#Region " Datos de la instalación "
+    ''' <summary>
+    ''' Some scale is configured (Config_Balanzas holds a row).
+    ''' </summary>
+    Public Shared Function HayConfigBalanzas() As Boolean
+        Return NumeroDeRegistros("Config_Balanzas") > 0
+    End Function
+
+    ''' <summary>
+    ''' Some room (salón) is defined.
+    ''' </summary>
+    Public Shared Function UsaSalones() As Boolean
+        Return NumeroDeRegistros("Salones") > 0
+    End Function
+
+    ''' <summary>
+    ''' The installation has a single terminal.
+    ''' </summary>
+    Public Shared Function IsSingleTerminalInstallation() As Boolean
+        Return NumeroDeRegistros("Terminales") = 1
+    End Function
+
+    ''' <summary>
+    ''' The help file of the application: its name with the .chm extension.
+    ''' </summary>
+    Public Shared Function GetHelpFilePath() As String
+        Return zClsAplicacion.CadenaAplicacion() & ".chm"
+    End Function
+
+    Private Shared Function NumeroDeRegistros(ByVal Tabla As String) As Integer
+        Using Adaptador As New zTableAdapter
+            Return CInt(Adaptador.UtilEscalar(zTableAdapter.TaCmdUtil.NumRegistros, Tabla, "", "", ""))
+        End Using
+    End Function
+#End Region
+
 End Class

@@ -825,7 +825,7 @@ Partial Public Class ArticleImporter2
                                                             If askConfirmation = True Then
                                                                 ' The dialog defaults to No, so pressing Enter keeps
                                                                 ' the current price.
-                                                                confirmAnswer = zInterCU.MessageBoxRENVEREL(String.Format(Traducs.Traducs.Traduc(7786), articleCode, article.Datos.Descripcion, article.Datos.PVP1, newPvp) & Traducs.Traducs.Traduc(7787), Traducs.Traducs.Traduc(7789), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, MessageBoxStyles.EstiloBasico.Alarma, 0, False)
+                                                                confirmAnswer = zInterCU.MessageBoxRENVEREL(String.Format(Traducs.Traducs.Traduc(7786), articleCode, article.Datos.Descripcion, article.Datos.PVP1, newPvp) & Traducs.Traducs.Traduc(7787), Traducs.Traducs.Traduc(7789), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False)
                                                             Else
                                                                 confirmAnswer = DialogResult.Yes
                                                             End If

@@ -594,7 +594,7 @@ Partial Public Class ArticleImporter2
                     bloqueado = True
                 End If
                 If bloqueado Then
-                    MessageBoxOk(Traduc(21119), MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+                    MessageBoxOk(Traduc(21119), MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
                     Exit Sub
                 End If
             End If

@@ -45,7 +45,7 @@ Partial Public Class CashClosing
 
         'Compruebo que exista el codigo en la tabla del arqueo
         If Not oArqueo.Leer("1") Then
-            zInterCU.MessageBoxOk(Traduc(6094), MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+            zInterCU.MessageBoxOk(Traduc(6094), MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
             Return False
         End If
 
@@ -500,7 +500,7 @@ Partial Public Class CashClosing
         ' The permission is checked only when at least one report is queued. With a at 0 the run
         ' goes on to the licence check and may still print the cash count.
         If a > 0 AndAlso Not WaiterPermissions.HasPermission("InformesAutomaticos") Then
-            zInterCU.MessageBoxOk(Traduc(6095), MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+            zInterCU.MessageBoxOk(Traduc(6095), MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
             Return False
         End If
 
@@ -510,7 +510,7 @@ Partial Public Class CashClosing
         ' and nothing has been printed when it fails.
         sLicenciasSinAncho = WaiterPermissions.LicenciasImpresionesAutomaticas("T", Turno.Terminal.Codigo, Turno.Terminal.Codigo)
         If sLicenciasSinAncho <> "" Then
-            zInterCU.MessageBoxOk(sLicenciasSinAncho, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+            zInterCU.MessageBoxOk(sLicenciasSinAncho, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
             Return False
         End If
 
@@ -519,7 +519,7 @@ Partial Public Class CashClosing
         ' bSoloTrozoTicket is set.
         If a > 0 AndAlso Not bSoloTrozoTicket Then
             zInterCU.MessageBoxQuestion(Traduc(6096), MessageBoxButtons.YesNo, MessageBoxIcon.Question,
-                                        MessageBoxDefaultButton.Button2, oResp, MessageBoxStyles.EstiloBasico.Normal, 0, False)
+                                        MessageBoxDefaultButton.Button2, oResp, zMsgBox.EstiloBasico.Medio, 0, False)
 
             If oResp = DialogResult.No Then
                 Return False

@@ -87,14 +87,14 @@ Partial Public Class ClientControlForm
             ' The customer must be found first; if it is not, the form is never shown and nothing
             ' is locked.
             If Not GeneralCarglme.Situar_Clientes(ElCodigoRecuperar) Then  'Situarme en el cliente que quiero editar
-                zInterCU.MessageBoxOk(Traduc(6474), MessageBoxIcon.Exclamation, MessageBoxStyles.EstiloBasico.SoloBotonSalir, 0, False)
+                zInterCU.MessageBoxOk(Traduc(6474), MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             End If
             ' The record is read and locked in one step. If the lock fails, for example because
             ' the record is held elsewhere, the method exits before the form is shown, so no
             ' Desbloquear is needed.
             If Not Me.RMtoDat.LeerConBloqueo(True, s_Codigo) Then
-                zInterCU.MessageBoxOk(Traduc(11308), MessageBoxIcon.Exclamation, MessageBoxStyles.EstiloBasico.SoloBotonSalir, 0, False)
+                zInterCU.MessageBoxOk(Traduc(11308), MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             End If
         End If
@@ -107,7 +107,7 @@ Partial Public Class ClientControlForm
             ' soon as that succeeds.
             Me.RMtoDat.Autonumerico = True
             If Not Me.RMtoDat.NuevoConAutocodigo(vCampos7, vCampos8) Then
-                MessageBoxOk(Traduc(14115), MessageBoxIcon.Exclamation, MessageBoxStyles.EstiloBasico.SoloBotonSalir, 0, False)
+                MessageBoxOk(Traduc(14115), MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             Else
                 Me.RMtoDat.Autonumerico = False
@@ -115,7 +115,7 @@ Partial Public Class ClientControlForm
             ' The new record is locked before any default is written into it. A failed lock exits
             ' without showing the form.
             If Not Me.RMtoDat.Bloquear Then
-                zInterCU.MessageBoxOk(Traduc(11308), MessageBoxIcon.Exclamation, MessageBoxStyles.EstiloBasico.SoloBotonSalir, 0, False)
+                zInterCU.MessageBoxOk(Traduc(11308), MessageBoxIcon.Exclamation, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             Else
                 ' Defaults for a new customer: payment method 1, and the caller data goes to the

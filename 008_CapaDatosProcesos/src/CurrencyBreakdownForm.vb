@@ -34,7 +34,7 @@ Partial Public Class CurrencyBreakdownForm
   Private Function LoadCurrencyBreakdown() As Boolean
     ' Nothing below runs on failure, not even awcp.
     If awcc.Leer("1") = False Then
-      zInterCU.MessageBoxOk(Traduc(11390), MessageBoxStyles.EstiloBasico.Atencion, 0, False)
+      zInterCU.MessageBoxOk(Traduc(11390), zMsgBox.EstiloBasico.Medio, 0, False)
       Return False
     End If
 
@@ -388,7 +388,7 @@ Partial Public Class CurrencyBreakdownForm
     Dim listing As New ParameterListing
     ' The default button is No, so pressing Enter cancels. Returning here leaves nothing started
     ' on the printer.
-    If zInterCU.MessageBoxBDP(Traduc(11392), zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, MessageBoxStyles.EstiloBasico.Atencion, 0, False) = DialogResult.No Then Return
+    If zInterCU.MessageBoxBDP(Traduc(11392), zClsTraducConfig.KdiAtencion, MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False) = DialogResult.No Then Return
     Dim tex As String
     Dim totalUnits As Decimal = 0
     Dim totalAmount As Decimal = 0

@@ -74,9 +74,9 @@ Public Class DocumentSalesQuery
 
 
         'Pedir total documentos con el filtro
-        Dim lnTotalDocumentos As Long = If(moSesion.uzn(
+        Dim lnTotalDocumentos As Long = If(moSesion.ExecuteScalar(
             String.Format("SELECT Count({1}.{0}) FROM {1} {2}", dsDocumentos.Documentos_Cabecera.NumeroColumn.ColumnName, dsDocumentos.Documentos_Cabecera.TableName, sQueryFiltrado),
-            New List(Of SqlParameter)).bdla, -1)
+            New List(Of SqlParameter)).Value, -1)
 
         ' lnTotalDocumentos counts every filtered header without paging, so callers can work out
         ' page counts. It is -1 when the count result is Nothing.
@@ -92,7 +92,7 @@ Public Class DocumentSalesQuery
 
         ' Headers must be loaded first, because the employee list and the Tipo = 4 check read them
         ' from the data set.
-        If Not moSesion.uzn(dsDocumentos.Documentos_Cabecera, sQueryDocs) Then
+        If Not moSesion.ejecutarSelect(dsDocumentos.Documentos_Cabecera, sQueryDocs) Then
             Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
         End If
 
@@ -100,7 +100,7 @@ Public Class DocumentSalesQuery
         ' Detail rows match headers on Serie plus Numero.
         sQuery = $"SELECT Documentos_Pagos.*
                         FROM Documentos_Pagos INNER JOIN ({sQueryDocs}) as DocsCabe ON DocsCabe.Serie = Documentos_Pagos.Serie AND DocsCabe.Numero = Documentos_Pagos.Numero"
-        If Not moSesion.uzn(dsDocumentos.Documentos_Pagos, sQuery) Then
+        If Not moSesion.ejecutarSelect(dsDocumentos.Documentos_Pagos, sQuery) Then
             Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
         End If
 
@@ -109,7 +109,7 @@ Public Class DocumentSalesQuery
                         FROM Documentos_Lineas INNER JOIN ({sQueryDocs}) as DocsCabe ON 
                                 DocsCabe.Serie = Documentos_Lineas.Serie AND 
                                 DocsCabe.Numero = Documentos_Lineas.Numero"
-        If Not moSesion.uzn(dsDocumentos.Documentos_Lineas, sQueryLineas) Then
+        If Not moSesion.ejecutarSelect(dsDocumentos.Documentos_Lineas, sQueryLineas) Then
             Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
         End If
 
@@ -147,7 +147,7 @@ Public Class DocumentSalesQuery
             ' those tables stay empty.
             sQuery = $"SELECT Documentos_Fastfood.*
                         FROM Documentos_Fastfood INNER JOIN ({sQueryDocs}) as DocsCabe ON DocsCabe.Serie = Documentos_Fastfood.Serie AND DocsCabe.Numero = Documentos_Fastfood.Numero"
-            If Not moSesion.uzn(dsDocumentos.Documentos_Fastfood, sQuery) Then
+            If Not moSesion.ejecutarSelect(dsDocumentos.Documentos_Fastfood, sQuery) Then
                 Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
             End If
 
@@ -155,7 +155,7 @@ Public Class DocumentSalesQuery
                         FROM Documentos_Menus INNER JOIN ({sQueryDocs}) as DocsCabe ON 
                                 DocsCabe.Serie = Documentos_Menus.Serie AND 
                                 DocsCabe.Numero = Documentos_Menus.Numero"
-            If Not moSesion.uzn(dsDocumentos.Documentos_Menus, sQuery) Then
+            If Not moSesion.ejecutarSelect(dsDocumentos.Documentos_Menus, sQuery) Then
                 Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
             End If
 
@@ -163,7 +163,7 @@ Public Class DocumentSalesQuery
                         FROM Documentos_Packs INNER JOIN ({sQueryDocs}) as DocsCabe ON 
                                 DocsCabe.Serie = Documentos_Packs.Serie AND 
                                 DocsCabe.Numero = Documentos_Packs.Numero"
-            If Not moSesion.uzn(dsDocumentos.Documentos_Packs, sQuery) Then
+            If Not moSesion.ejecutarSelect(dsDocumentos.Documentos_Packs, sQuery) Then
                 Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
             End If
 
@@ -171,7 +171,7 @@ Public Class DocumentSalesQuery
                         FROM Documentos_Suplementos INNER JOIN ({sQueryDocs}) as DocsCabe ON 
                                 DocsCabe.Serie = Documentos_Suplementos.Serie AND 
                                 DocsCabe.Numero = Documentos_Suplementos.Numero"
-            If Not moSesion.uzn(dsDocumentos.Documentos_Suplementos, sQuery) Then
+            If Not moSesion.ejecutarSelect(dsDocumentos.Documentos_Suplementos, sQuery) Then
                 Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
             End If
 
@@ -185,7 +185,7 @@ Public Class DocumentSalesQuery
                                 FROM SubLineasAlbaran INNER JOIN ({sQueryDocs}) as DocsCabe ON 
                                                 SubLineasAlbaran.CodSerie = DocsCabe.Serie And 
                                                 SubLineasAlbaran.CodNumero = DocsCabe.Numero"
-                If Not moSesion.uzn(dsDocumentos.SubLineasAlbaran, qMenusAlb) Then
+                If Not moSesion.ejecutarSelect(dsDocumentos.SubLineasAlbaran, qMenusAlb) Then
                     Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
                 End If
 
@@ -201,7 +201,7 @@ Public Class DocumentSalesQuery
                 ' Linea, not the header's. If the table defines a primary key, Merge overwrites
                 ' matching rows instead of duplicating them.
                 Dim primenus As New DsDocumentos.Documentos_MenusDataTable
-                If Not moSesion.uzn(primenus, sQuery) Then
+                If Not moSesion.ejecutarSelect(primenus, sQuery) Then
                     Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
                 End If
                 dsDocumentos.Documentos_Menus.Merge(primenus)
@@ -214,7 +214,7 @@ Public Class DocumentSalesQuery
                                                     DocsLinAlbaran.Numero = Documentos_Fastfood.Numero And 
                                                     DocsLinAlbaran.Linea = Documentos_Fastfood.Linea_Documentos"
                 Dim priffs As New DsDocumentos.Documentos_FastfoodDataTable
-                If Not moSesion.uzn(priffs, sQuery) Then
+                If Not moSesion.ejecutarSelect(priffs, sQuery) Then
                     Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
                 End If
                 dsDocumentos.Documentos_Fastfood.Merge(priffs)
@@ -226,7 +226,7 @@ Public Class DocumentSalesQuery
                                                     DocsLinAlbaran.Numero = Documentos_Suplementos.Numero And 
                                                     DocsLinAlbaran.Linea = Documentos_Suplementos.Linea_Documentos"
                 Dim primsups As New DsDocumentos.Documentos_SuplementosDataTable
-                If Not moSesion.uzn(primsups, sQuery) Then
+                If Not moSesion.ejecutarSelect(primsups, sQuery) Then
                     Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
                 End If
                 dsDocumentos.Documentos_Suplementos.Merge(primsups)
@@ -238,7 +238,7 @@ Public Class DocumentSalesQuery
                                                     DocsLinAlbaran.Numero = Documentos_Packs.Numero And 
                                                     DocsLinAlbaran.Linea = Documentos_Packs.Linea_Documentos"
                 Dim primpacks As New DsDocumentos.Documentos_PacksDataTable
-                If Not moSesion.uzn(primpacks, sQuery) Then
+                If Not moSesion.ejecutarSelect(primpacks, sQuery) Then
                     Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
                 End If
                 dsDocumentos.Documentos_Packs.Merge(primpacks)
@@ -253,7 +253,7 @@ Public Class DocumentSalesQuery
                         FROM Documentos_Tratamientos INNER JOIN ({sQueryDocs}) as DocsCabe ON 
                                 DocsCabe.Serie = Documentos_Tratamientos.Serie AND 
                                 DocsCabe.Numero = Documentos_Tratamientos.Numero"
-            If Not moSesion.uzn(dsDocumentos.Documentos_Tratamientos, sQuery) Then
+            If Not moSesion.ejecutarSelect(dsDocumentos.Documentos_Tratamientos, sQuery) Then
                 Return New PosDocumentsLoader(PosDocumentsLoader.PosDocumentScope.ErrorRecuperarDatosTablas)
             End If
         End If

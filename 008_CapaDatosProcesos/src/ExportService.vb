@@ -232,7 +232,7 @@ Partial Public Class ExportService
 
 		Dim sGroupBy As String
 
-		If Not oBD.Rellenar(dtConfig, "*", "Config_Export", "Codigo=@CodigoPlantilla", _
+		If Not oBD.FillTable(dtConfig, "*", "Config_Export", "Codigo=@CodigoPlantilla", _
 												New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@CodigoPlantilla", CodigoPlantilla)}, "", False, True, "") Then Return New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD)
 
 		' Only the first configuration row of the template is used. A template that is missing, or
@@ -300,7 +300,7 @@ Partial Public Class ExportService
 
 		' If any query fails, ErrorBD is returned and the tables already read are dropped. No
 		' partial result is returned.
-		If Not oBD.Rellenar(dtLineas, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
+		If Not oBD.FillTable(dtLineas, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
 
 		' ------------------------------------------------------------------------------------------
 		' Menus
@@ -317,7 +317,7 @@ Partial Public Class ExportService
 
 		sFlt = FiltroDesglose("Documentos_Menus.", nTermIni, nTermFin, FechaInicio, FechaFin)
 
-		If Not oBD.Rellenar(dtMenus, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
+		If Not oBD.FillTable(dtMenus, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
 
 		' ------------------------------------------------------------------------------------------
 		' FastFood
@@ -333,7 +333,7 @@ Partial Public Class ExportService
 
 		sFlt = FiltroDesglose("Documentos_Fastfood.", nTermIni, nTermFin, FechaInicio, FechaFin)
 
-		If Not oBD.Rellenar(dtFastFood, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
+		If Not oBD.FillTable(dtFastFood, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
 
 		' ------------------------------------------------------------------------------------------
 		' Tratamientos
@@ -349,7 +349,7 @@ Partial Public Class ExportService
 
 		sFlt = FiltroDesglose("Documentos_Tratamientos.", nTermIni, nTermFin, FechaInicio, FechaFin)
 
-		If Not oBD.Rellenar(dtTratamientos, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
+		If Not oBD.FillTable(dtTratamientos, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
 
 		' ------------------------------------------------------------------------------------------
 		' Suplementos Extra Menú
@@ -367,7 +367,7 @@ Partial Public Class ExportService
 		' apart from menus.
 		sFlt = FiltroDesglose("Documentos_Suplementos.", nTermIni, nTermFin, FechaInicio, FechaFin) & " AND (Documentos_Suplementos.Suplemento_De_Menu = 'False')"
 
-		If Not oBD.Rellenar(dtSuplementosEXTRA, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
+		If Not oBD.FillTable(dtSuplementosEXTRA, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
 
 		' ------------------------------------------------------------------------------------------
 		' LINEAS TIPO PACKS
@@ -383,7 +383,7 @@ Partial Public Class ExportService
 
 		sFlt = FiltroDesglose("Documentos_Packs.", nTermIni, nTermFin, FechaInicio, FechaFin)
 
-		If Not oBD.Rellenar(dtPacks, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
+		If Not oBD.FillTable(dtPacks, sCampos, sFrom, sFlt, New List(Of SqlParameter), "PLU", False, True, sGroupBy) Then BuildExportData = New DetailedSalesExport(DetailedSalesExport.DetailedSalesExportKind.ErrorBD) : Exit Function
 
 		' ------------------------------------------------------------------------------------------
 		' *** PROCESO ***

@@ -9,20 +9,20 @@ Public Class FilterParameterFactory
         Dim lista As New List(Of ListParameter)
         ' These instances are new on every call but shared across cases, so each is added at most
         ' once per list. A case that needs other defaults builds its own instance inline.
-        Dim numeroInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.NumberList, .NombreParametro = Traducs.Traducs.Traduc(21244), .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "999999"}
-        Dim fechaInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.DateList, .NombreParametro = Traducs.Traducs.Traduc(21239), .TipoValor = GetType(Date)}
+        Dim numeroInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.Numeros, .NombreParametro = Traducs.Traducs.Traduc(21244), .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "999999"}
+        Dim fechaInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.Fechas, .NombreParametro = Traducs.Traducs.Traduc(21239), .TipoValor = GetType(Date)}
         ' This converts local midnight to UTC in round-trip format. In a UTC+2 zone, today 00:00
         ' becomes yesterday 22:00Z. Both bounds are equal, so the default range is one day.
         fechaInicialFinal.ValorPorDefecto1 = Date.Today.ToUniversalTime.ToString("o")
         fechaInicialFinal.ValorPorDefecto2 = Date.Today.ToUniversalTime.ToString("o")
         ' The upper bound 9999999999999 has 13 digits, which is beyond the Int32 maximum of
         ' 2147483647, so Int64 is required.
-        Dim codigoInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList, .NombreParametro = Traducs.Traducs.Traduc(21247), .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "9999999999999"}
-        Dim marcaInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList8, .NombreParametro = "Marca Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "999"}
-        Dim flia As New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList9, .NombreParametro = "Familia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"}
-        Dim facturados As New ListParameter With {.CodigoParametro = EnumListFilter.NumberListA2, .NombreParametro = "1-Todos / 2-Alb. Facturados / 3-Alb. Pendientes", .TipoValor = GetType(Int32), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "1"}
-        Dim serieInicialfinal As New ListParameter With {.CodigoParametro = EnumListFilter.String, .NombreParametro = "Serie Inicial/Final", .TipoValor = GetType(String), .ValorPorDefecto1 = " ", .ValorPorDefecto2 = "zzzzzz"}
-        Dim empleadoInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList5, .NombreParametro = "Empleado Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "999999"}
+        Dim codigoInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.Articulos, .NombreParametro = Traducs.Traducs.Traduc(21247), .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "9999999999999"}
+        Dim marcaInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.Marcas, .NombreParametro = "Marca Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "999"}
+        Dim flia As New ListParameter With {.CodigoParametro = EnumListFilter.Familias, .NombreParametro = "Familia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"}
+        Dim facturados As New ListParameter With {.CodigoParametro = EnumListFilter.EstadoAlbaran, .NombreParametro = "1-Todos / 2-Alb. Facturados / 3-Alb. Pendientes", .TipoValor = GetType(Int32), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "1"}
+        Dim serieInicialfinal As New ListParameter With {.CodigoParametro = EnumListFilter.Series, .NombreParametro = "Serie Inicial/Final", .TipoValor = GetType(String), .ValorPorDefecto1 = " ", .ValorPorDefecto2 = "zzzzzz"}
+        Dim empleadoInicialFinal As New ListParameter With {.CodigoParametro = EnumListFilter.Empleados, .NombreParametro = "Empleado Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "999999"}
         Select Case tipoExportacion
             Case ExportacionEnum.AlbaranesClientes
                 lista.Add(serieInicialfinal)
@@ -40,7 +40,7 @@ Public Class FilterParameterFactory
             Case ExportacionEnum.AlbaranesGastos
                 lista.Add(serieInicialfinal)
                 lista.Add(fechaInicialFinal)
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberListA, .NombreParametro = "Provincia", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "0"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.Provincia, .NombreParametro = "Provincia", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "0"})
                 lista.Add(facturados)
             Case ExportacionEnum.articulos
                 lista.Add(numeroInicialFinal)
@@ -54,24 +54,24 @@ Public Class FilterParameterFactory
                 lista.Add(fechaInicialFinal)
                 lista.Add(codigoInicialFinal)
                 lista.Add(flia)
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList10, .NombreParametro = "SubFamilia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"})
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList7, .NombreParametro = "Tipo Artículo Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.SubFamilias, .NombreParametro = "SubFamilia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.TiposArticulo, .NombreParametro = "Tipo Artículo Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"})
                 lista.Add(marcaInicialFinal)
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberListA3, .NombreParametro = "1-Sin Agrupación / 2-Agrupar por Familias / 3-Agrupar por SubFamilias / 4-Agrupar por Tipo de Artículo / 5-Agrupar por Marca", .TipoValor = GetType(Int32), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "1"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.TipoAgrupacionArticulo, .NombreParametro = "1-Sin Agrupación / 2-Agrupar por Familias / 3-Agrupar por SubFamilias / 4-Agrupar por Tipo de Artículo / 5-Agrupar por Marca", .TipoValor = GetType(Int32), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "1"})
             Case ExportacionEnum.facturasCliente
                 lista.Add(numeroInicialFinal)
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberListB, .NombreParametro = "Forma de Pago", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "1"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.FormaDePago, .NombreParametro = "Forma de Pago", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "1", .ValorPorDefecto2 = "1"})
             Case ExportacionEnum.IME
                 ' IME defaults to yesterday rather than today, so it builds its own date parameter
                 ' with the same code and label instead of reusing fechaInicialFinal.
                 Dim fecha As Date = Date.Today.AddDays(-1)
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.DateList, .NombreParametro = Traducs.Traducs.Traduc(21239), .TipoValor = GetType(Date), .ValorPorDefecto1 = fecha.ToUniversalTime.ToString("o"), .ValorPorDefecto2 = fecha.ToUniversalTime.ToString("o")})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.Fechas, .NombreParametro = Traducs.Traducs.Traduc(21239), .TipoValor = GetType(Date), .ValorPorDefecto1 = fecha.ToUniversalTime.ToString("o"), .ValorPorDefecto2 = fecha.ToUniversalTime.ToString("o")})
                 lista.Add(numeroInicialFinal)
                 lista.Add(codigoInicialFinal)
                 lista.Add(marcaInicialFinal)
                 lista.Add(flia)
                 ' The upper SubFamilia bound here is 97, not the 999 used by the other cases.
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList10, .NombreParametro = "SubFamilia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "97"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.SubFamilias, .NombreParametro = "SubFamilia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "97"})
                 lista.Add(facturados)
             Case ExportacionEnum.pedidoscliente
                 lista.Add(serieInicialfinal)
@@ -84,9 +84,9 @@ Public Class FilterParameterFactory
                 lista.Add(numeroInicialFinal)
                 ' This has the same code and label as codigoInicialFinal but starts at 0 instead
                 ' of 1, so it is a separate instance.
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList, .NombreParametro = Traducs.Traducs.Traduc(21247), .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "9999999999999"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.Articulos, .NombreParametro = Traducs.Traducs.Traduc(21247), .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "9999999999999"})
                 lista.Add(marcaInicialFinal)
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList10, .NombreParametro = "SubFamilia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.SubFamilias, .NombreParametro = "SubFamilia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"})
                 lista.Add(facturados)
             Case ExportacionEnum.pedidosClienteConLineas
                 lista.Add(serieInicialfinal)
@@ -95,7 +95,7 @@ Public Class FilterParameterFactory
                 lista.Add(codigoInicialFinal)
                 lista.Add(marcaInicialFinal)
                 lista.Add(flia)
-                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.NumberTwoList10, .NombreParametro = "SubFamilia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"})
+                lista.Add(New ListParameter With {.CodigoParametro = EnumListFilter.SubFamilias, .NombreParametro = "SubFamilia Inicial/Final", .TipoValor = GetType(Int64), .ValorPorDefecto1 = "0", .ValorPorDefecto2 = "999"})
                 lista.Add(facturados)
             ' These are plain numbers, not ExportacionEnum members. All three add the same two
             ' fields in the same order.

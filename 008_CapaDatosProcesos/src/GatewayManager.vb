@@ -44,7 +44,7 @@ Partial Public Class GatewayManager
 		' Handy blocks take the first active row of their Tipo whatever its Servidor, so every
 		' Handy shares that row. Android_Handy blocks pick the row that belongs to this device's
 		' IP.
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Galvonia Then
 
 			'Solo uno!
 
@@ -59,14 +59,14 @@ Partial Public Class GatewayManager
 
 				'Abrir QR de pago previo
 				Visapay_Sola.PasarelaInit()
-				_gateways.Add(PaymentGatewayManager.TipoPasarela.Black_VisapayMovilSola, Visapay_Sola)
+				_gateways.Add(PaymentGatewayManager.TipoPasarela.GlobalPaymentDesdeTPV, Visapay_Sola)
 				Exit For
 
 			Next
 
 		End If
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
 			' Rows are taken in the order Select returns them; the first one whose host equals the
 			' device IP wins.
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select("Activo = True AND Tipo = 7")
@@ -82,56 +82,56 @@ Partial Public Class GatewayManager
 
 					'Abrir QR de pago previo
 					Visapay_Sola.PasarelaInitRemota()
-					_gateways.Add(PaymentGatewayManager.TipoPasarela.Android_VisapayMovilSola, Visapay_Sola)
+					_gateways.Add(PaymentGatewayManager.TipoPasarela.GlobalPaymentDesdeAndroid, Visapay_Sola)
 					Exit For
 				End If
 			Next
 		End If
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Galvonia Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select("Activo = True AND Tipo = 8")
 				Dim TefEmbedBlack_Sola As New HttpTerminalGateway(row.Servidor, 0, False, 0, row.TipoImpresion, _log, config.GeneralConfig.PaytefHTTP_NO_TarjetaEnDevolucion)
 				TefEmbedBlack_Sola.Printer = New StatusDisplayForm()
-				_gateways.Add(PaymentGatewayManager.TipoPasarela.Black_TefEmbebidoSola, TefEmbedBlack_Sola)
+				_gateways.Add(PaymentGatewayManager.TipoPasarela.PaytefHTTPDesdeTPV, TefEmbedBlack_Sola)
 
 				Exit For
 			Next
 		End If
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
 			' Here the filter needs Servidor to equal the device IP exactly, unlike Tipo 7 above,
 			' so a row with a port suffix never matches.
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 9 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim TefEmbedAndroid_Sola As New HttpTerminalGateway(row.Servidor, 0, True, 0, row.TipoImpresion, _log, config.GeneralConfig.PaytefHTTP_NO_TarjetaEnDevolucion)
 				TefEmbedAndroid_Sola.Printer = New ProcessStateHolder
-				_gateways.Add(PaymentGatewayManager.TipoPasarela.Android_TefEmbebidoHandySola, TefEmbedAndroid_Sola)
+				_gateways.Add(PaymentGatewayManager.TipoPasarela.PaytefHTTPDesdeAndroid, TefEmbedAndroid_Sola)
 				Exit For
 
 			Next
 		End If
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Galvonia Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select("Activo = True AND Tipo = 3")
 				Dim Terminal_Sola As New TerminalGateway(row.Servidor, False, _log)
 				Terminal_Sola.Printer = New StatusDisplayForm()
-				_gateways.Add(PaymentGatewayManager.TipoPasarela.Black_TerminalSola, Terminal_Sola)
+				_gateways.Add(PaymentGatewayManager.TipoPasarela.EcopaynetDesdeTPV, Terminal_Sola)
 				Exit For
 
 			Next
 		End If
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 11 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim Terminal_Sola As New TerminalGateway(row.Servidor, True, _log)
 				Terminal_Sola.Printer = New ProcessStateHolder()
-				_gateways.Add(PaymentGatewayManager.TipoPasarela.Android_TerminalSola, Terminal_Sola)
+				_gateways.Add(PaymentGatewayManager.TipoPasarela.EcopaynetDesdeAndroid, Terminal_Sola)
 				Exit For
 
 			Next
 		End If
 
 		'ClearOne
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Galvonia Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select("Activo = True AND Tipo = 12")
 				' For this Tipo the Servidor column holds JSON configuration, not an address. A
 				' parse failure is not caught, so the blocks after this one would not run.
@@ -146,7 +146,7 @@ Partial Public Class GatewayManager
 
 				' Reached only after ClearOneInit returns; if it throws, the key is not
 				' registered.
-				_gateways.Add(PaymentGatewayManager.TipoPasarela.ClearOnePOCO, Gestor)
+				_gateways.Add(PaymentGatewayManager.TipoPasarela.ClearOne, Gestor)
 				Exit For
 
 			Next
@@ -155,7 +155,7 @@ Partial Public Class GatewayManager
 
 		'DAM1
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Galvonia Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select("Activo = True AND Tipo = 24")
 				' A failing constructor is swallowed and ends the loop. The gateway stays
 				' unregistered, no later row is tried, and setup carries on with the next
@@ -165,7 +165,7 @@ Partial Public Class GatewayManager
 					' True), 2 gives (False, False).
 					Dim Gestor As New PaymentsenseGateway(row.Apikey, row.Login, row.SecretKey, row.Descripcion, row.Servidor, row.TipoImpresion = 1, row.TipoImpresion <> 2, config.GeneralConfig, testMode, _log)
 					Gestor.Printer = New StatusDisplayForm()
-					_gateways.Add(PaymentGatewayManager.TipoPasarela.DAM1PayTefHandy, Gestor)
+					_gateways.Add(PaymentGatewayManager.TipoPasarela.DojoPAC, Gestor)
 					Exit For
 
 				Catch ex As Exception
@@ -175,7 +175,7 @@ Partial Public Class GatewayManager
 			Next
 		End If
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
 
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Servidor = {zSQL.Cadena(_device.IP)} AND Tipo = 27")
 				Dim reciboClienteTiposImpresion As TipoImpresionUnReciboEnVenta
@@ -195,18 +195,18 @@ Partial Public Class GatewayManager
 				_gateways.Add(PaymentGatewayManager.TipoPasarela.DojoPocketSoloAndroid, Gestor)
 				Exit For
 			Next
-		ElseIf _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Handy Then
+		ElseIf _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Galvonia Then
 			Dim Gestor As New PrintablePaymentGateway(PaymentGatewayManager.TipoPasarela.DojoPocketSoloAndroid, TipoImpresionUnReciboEnVenta.Imprimir, TipoImpresionUnReciboEnVenta.Imprimir)
 			_gateways.Add(PaymentGatewayManager.TipoPasarela.DojoPocketSoloAndroid, Gestor)
 		End If
 
 		'Global Payment
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Galvonia Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select("Activo = True AND Tipo = 28")
 				Dim Gestor As New GlobalPaymentsGateway(row.Servidor, _log, row.ReciboClienteTipoImp, row.ReciboEstablecimientoTipoImp)
 				Gestor.Printer = New StatusDisplayForm()
-				_gateways.Add(PaymentGatewayManager.TipoPasarela.GlobalPaymentHandy, Gestor)
+				_gateways.Add(PaymentGatewayManager.TipoPasarela.GlobalPaymentAgnosticaTPV, Gestor)
 				Exit For
 
 			Next
@@ -214,7 +214,7 @@ Partial Public Class GatewayManager
 
 		'Agnóstica
 
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
 
 			' As with Tipo 9, Servidor must equal the device IP exactly.
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Servidor = {zSQL.Cadena(_device.IP)} AND Tipo = 29")
@@ -227,12 +227,12 @@ Partial Public Class GatewayManager
 
 		' Same failure rule as Tipo 24: a throwing constructor leaves this provider unregistered
 		' without stopping setup.
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Galvonia Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select("Activo = True AND Tipo = 30")
 				Try
 					Dim Gestor As New HoneiPaymentGateway(row.Apikey, row.Descripcion, row.SecretKey, _log)
 					Gestor.Printer = New StatusDisplayForm()
-					_gateways.Add(PaymentGatewayManager.TipoPasarela.Honei, Gestor)
+					_gateways.Add(PaymentGatewayManager.TipoPasarela.HoneiTPV, Gestor)
 					Exit For
 
 				Catch ex As Exception
@@ -243,11 +243,11 @@ Partial Public Class GatewayManager
 
 		' Android_TerminalRemota is a different key from Android_TerminalSola, so Tipo 11 and Tipo
 		' 31 rows for the same IP can both register.
-		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android_Handy Then
+		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 31 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim Gestor As New TerminalGateway(row.Servidor, True, _log)
 				Gestor.Printer = New ProcessStateHolder
-				_gateways.Add(PaymentGatewayManager.TipoPasarela.Android_TerminalRemota, Gestor)
+				_gateways.Add(PaymentGatewayManager.TipoPasarela.HoneiAndroid, Gestor)
 				Exit For
 
 			Next

@@ -117,11 +117,11 @@ Partial Public Class MenuDescriptionLoader
 
         'AHORA CARGAMOS LOS DESCRIPTORES QUE VAMOS A NECESITAR
         Dim resultDescrip As DeliveryItemList = _lectorAjustes.loadDescriptoresLenguaje(descriptoresNecesarios, idIdioma)
-        If resultDescrip.qError <> MenuPriceTable.MenuPriceTableKind.qOK Then
-            Return New MenuPriceTable(resultDescrip.qError)
+        If resultDescrip.GetStatus() <> MenuPriceTable.MenuPriceTableKind.qOK Then
+            Return New MenuPriceTable(resultDescrip.GetStatus())
         End If
 
-        Dim diccDescriptores As List(Of DecimalCodeName) = resultDescrip.Datos.ToList()
+        Dim diccDescriptores As List(Of DecimalCodeName) = resultDescrip.GetData().ToList()
         'cargamos para cada plu el diccionario
         For Each rowPlu As DataRow In dtPlus.Select
             ' Uses the translated descriptor when one exists for the group code. Otherwise it

@@ -252,7 +252,7 @@ Partial Public Class OrderEntry
 
         ' Applies to PC terminals only. A surcharge from 30% asks for confirmation, and 99.99% or
         ' more uses a generic text. The default is Yes.
-        If Device2.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.PC AndAlso purd.Cabecera.Recargo_Pct >= 30 Then
+        If Device2.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.TpvNet AndAlso purd.Cabecera.Recargo_Pct >= 30 Then
             Dim pAvisoRecargo As String
             If purd.Cabecera.Recargo_Pct < 99.99D Then
                 pAvisoRecargo = String.Format(Traducs.Traducs.Traduc(9860), CapaUtil.zDecimales.FPorcentaje(purd.Cabecera.Recargo_Pct))

@@ -255,7 +255,7 @@ Partial Public Class OrderEntry
 					Return
 				End If
 
-				If articleRow.CodigoAsocPack > Decimal.Zero AndAlso DeviceIdentifier.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.BascualaCR35PrinterWifiDisplay Then
+				If articleRow.CodigoAsocPack > Decimal.Zero AndAlso DeviceIdentifier.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.BALANZAANDROID_CS1200 Then
 					MessageBoxError(Traducs.Traducs.Traduc(15418), False, False)
 					Return
 				End If

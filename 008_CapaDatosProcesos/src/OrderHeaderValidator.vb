@@ -126,7 +126,7 @@ Partial Public Class OrderHeaderValidator
             Dim lx As String = ""
             ' lx comes back with detail that is appended to the duplicate-invoice message.
             If CustomerMaintenance.ComprobarFacturaDoble(drCabecera.Codigo_Cliente, drCabecera.Fecha_Pedido, lx) Then
-                zInterCU.MessageBoxBDP(Traduc(8363) & " " & lx, zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, MessageBoxStyles.EstiloBasico.Aviso, 0, True)
+                zInterCU.MessageBoxBDP(Traduc(8363) & " " & lx, zClsTraducConfig.KdiAtencion, MessageBoxButtons.OK, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, True)
                 ActivaError("")
             End If
         End If

@@ -134,6 +134,14 @@ Public Partial Class PaymentGatewayManager
         Public Notes As String
         'SMC-11319: Añadir identificador único de pago NSofa
         Public Comment As String
+
+        '' Datos de la tarjeta que devuelve el terminal
+        Public OperationNumber As String
+        Public TerminalId As String
+        Public EntryMode As String
+        Public VerificationMethod As String
+        Public CardLabel As String
+        Public ReceiptPrinted As Boolean
     End Class
 
     ''' <summary>
@@ -180,6 +188,27 @@ Public Partial Class PaymentGatewayManager
         NoDefinida = 100
     End Enum
 
+
+    ''' <summary>
+    ''' The name of the operation as the receipts print it, in capitals when Mayusculas.
+    ''' </summary>
+    Public Shared Function GetOperationText(ByVal Tipo As Operacion, ByVal Mayusculas As Boolean) As String
+        Dim Texto As String
+        Select Case Tipo
+            Case Operacion.Venta
+                Texto = "Venta"
+            Case Operacion.Devolucion
+                Texto = "Devolución"
+            Case Operacion.Preautorizacion
+                Texto = "Preautorización"
+            Case Operacion.Confirmacion
+                Texto = "Confirmación"
+            Case Else
+                Texto = ""
+        End Select
+        If Mayusculas Then Return Texto.ToUpper
+        Return Texto
+    End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If Not disposedValue Then

@@ -118,7 +118,7 @@ Partial Public Class PaymentTicketPrinter
                 ' instead.
                 Dim title As String = data.Extra1
                 If title.Trim() = "" Then
-                    title = PaymentGatewayManager.aocj(data.Operation, True)
+                    title = PaymentGatewayManager.GetOperationText(data.Operation, True)
                 End If
                 line = printer.CadenaParaJustificantes(title)
                 printer.ActivarExpandida()
@@ -126,13 +126,13 @@ Partial Public Class PaymentTicketPrinter
                 printer.DesactivarExpandida()
                 printer.EscribirTexto("")
 
-                line = labels("Comercio").PadRight(width) & data.aode
+                line = labels("Comercio").PadRight(width) & data.MerchantId
                 line = printer.CadenaParaJustificantes(line)
                 printer.EscribirTexto(line)
 
                 ' This continuation line has no label. It is indented by the label width so its
                 ' value lines up under the merchant value above.
-                line = New String(" "c, width) & data.aods
+                line = New String(" "c, width) & data.ShopCode
                 line = printer.CadenaParaJustificantes(line)
                 printer.EscribirTexto(line)
 
@@ -152,7 +152,7 @@ Partial Public Class PaymentTicketPrinter
                 line = printer.CadenaParaJustificantes(line)
                 printer.EscribirTexto(line)
 
-                line = labels("Fecha").PadRight(width) & data.aocs.ToShortDateString() & " " & data.aocs.ToShortTimeString()
+                line = labels("Fecha").PadRight(width) & data.OperationDate.ToShortDateString() & " " & data.OperationDate.ToShortTimeString()
                 line = printer.CadenaParaJustificantes(line)
                 printer.EscribirTexto(line)
 
@@ -168,7 +168,7 @@ Partial Public Class PaymentTicketPrinter
                 line = printer.CadenaParaJustificantes(line)
                 printer.EscribirTexto(line)
 
-                line = labels("AppLabel").PadRight(width) & data.aodr
+                line = labels("AppLabel").PadRight(width) & data.CardLabel
                 line = printer.CadenaParaJustificantes(line)
                 printer.EscribirTexto(line)
 
@@ -176,7 +176,7 @@ Partial Public Class PaymentTicketPrinter
                 ' from three fields joined by spaces.
                 Dim cardType As String = data.Extra2
                 If cardType = "" Then
-                    cardType = String.Format("{0} {1} {2}", data.Language, data.Signature, data.aodo)
+                    cardType = String.Format("{0} {1} {2}", data.Language, data.Signature, data.EntryMode)
                 End If
                 line = labels("Tipo").PadRight(width) & cardType
                 line = printer.CadenaParaJustificantes(line)
@@ -185,19 +185,19 @@ Partial Public Class PaymentTicketPrinter
 
                 ' The translated text is used as a format string, and the total fills its {0}
                 ' placeholder. The result is printed centred and expanded.
-                line = String.Format(Traducs.Traducs.Traduc(17671), zDecimales.bDecPrecioParaTotal(data.aocr))
+                line = String.Format(Traducs.Traducs.Traduc(17671), zDecimales.bDecPrecioParaTotal(data.Amount))
                 line = printer.CadenaParaJustificantes(line, True, False)
                 printer.ActivarExpandida()
                 printer.EscribirTexto(line)
                 printer.DesactivarExpandida()
                 printer.EscribirTexto("")
 
-                ' There are three mutually exclusive footers. If aody is set, it is printed alone.
+                ' There are three mutually exclusive footers. If Notes is set, it is printed alone.
                 ' Otherwise, if IsPrinted is set, blank lines are printed, with a caption and an
                 ' underscore rule on the customer copy only. Otherwise two translated lines are
                 ' printed.
-                If data.aody <> "" Then
-                    line = printer.CadenaParaJustificantes(data.aody, False, True)
+                If data.Notes <> "" Then
+                    line = printer.CadenaParaJustificantes(data.Notes, False, True)
                     printer.EscribirTexto(line)
                 ElseIf data.IsPrinted Then
                     If Not firstCopy Then

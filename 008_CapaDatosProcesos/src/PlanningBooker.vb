@@ -143,7 +143,7 @@ Partial Public Class PlanningBooker
                     lArtOld.Delete()
                     lListArticlesMoved.Add(lArtNew)
                 Next
-                If Me.zSession.uzn(lDts.Planning_Cita_Articulo).bdlc = 0 Then GoTo L0
+                If Me.zSession.DatosTrans(lDts.Planning_Cita_Articulo).ErrorCode = 0 Then GoTo L0
 
                 'Forzamos a recargar 
                 lRet = zDescibrarLlave(zLock, plngCodPlanning, pdtFecha)
@@ -156,7 +156,7 @@ Partial Public Class PlanningBooker
                     Dim lArtOld As DsPlanning.Planning_Cita_ArticuloRow = CType(lArticleRows(count), DsPlanning.Planning_Cita_ArticuloRow)
                     lArtOld.Delete()
                 Next
-                If Me.zSession.uzn(lDts.Planning_Cita_Articulo).bdlc <> 0 Then
+                If Me.zSession.DatosTrans(lDts.Planning_Cita_Articulo).ErrorCode <> 0 Then
                     'Forzamos a recargar 
                     lRet = zDescibrarLlave(zLock, plngCodPlanning, pdtFecha)
                     If Not String.IsNullOrEmpty(lRet) Then Return New ModifyPlanningElementCommand(lRet)
@@ -183,7 +183,7 @@ Partial Public Class PlanningBooker
 L0:
             ' The appointment is saved before any new article row is added to the table, so a
             ' failed save leaves no articles stored at the new coordinates.
-            If Me.zSession.uzn(lDts.Planning_Cita).bdlc <> 0 Then
+            If Me.zSession.DatosTrans(lDts.Planning_Cita).ErrorCode <> 0 Then
                 'Forzamos a recargar 
                 lRet = zDescibrarLlave(zLock, plngCodPlanning, pdtFecha)
                 If Not String.IsNullOrEmpty(lRet) Then Return New ModifyPlanningElementCommand(lRet)
@@ -197,7 +197,7 @@ L0:
 
             ' A failure here reports ArticlesUpdateFailed although the appointment change above is
             ' already saved.
-            If Me.zSession.uzn(lDts.Planning_Cita_Articulo).bdlc <> 0 Then
+            If Me.zSession.DatosTrans(lDts.Planning_Cita_Articulo).ErrorCode <> 0 Then
                 lRet = zDescibrarLlave(zLock, plngCodPlanning, pdtFecha)
                 If Not String.IsNullOrEmpty(lRet) Then Return New ModifyPlanningElementCommand(lRet)
 

@@ -159,7 +159,7 @@ Partial Public Class PrintingGateway
 		carta.rows.Add(linea)
 		carta.rows.Add(blankLine) 'linea en blanco
 
-		Dim sPan As String = payment.Pan
+		Dim sPan As String = payment.CardNumber
 
 		If forMerchant Then
 			' A captured signature takes precedence: it is printed as an image, and IsPrinted is

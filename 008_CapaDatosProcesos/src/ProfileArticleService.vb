@@ -495,7 +495,7 @@ Partial Public Class ProfileArticleService
         Dim tablaPerfilesEntity As New DsArticulosPerfiles.Articulos_PerfilDataTable
         ' If the read fails, the method returns a database error with no line log, and no row has
         ' been changed.
-        If Me.clsData.DatosTrans(tablaPerfilesEntity, "*", tablaPerfiles, filtro, parametros, "", False, True, "") = False Then
+        If Me.clsData.FillTable(tablaPerfilesEntity, "*", tablaPerfiles, filtro, parametros, "", False, True, "") = False Then
             Return New SalesTree(SalesTree.SalesKind.Error_en_base_de_datos)
         End If
 

@@ -239,7 +239,7 @@ Public Class ReportParametersForm
                 bError = True
             End If
             If bError Then
-                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             Else
                 g_IniPeriodoTPV = EmployeeStartValue.ValueInteger
@@ -267,7 +267,7 @@ Public Class ReportParametersForm
                 bError = True
             End If
             If bError Then
-                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             Else
                 r_zEUsuarioCriteries.OpeningTotal = TerminalValue.ValueDecimal
@@ -283,7 +283,7 @@ Public Class ReportParametersForm
             If RepTwoValue.ValueInteger < RepOneValue.ValueInteger Then bError = True
             If RepOneValue.ValueInteger = 0 And RepTwoValue.ValueInteger = 0 Then bError = True
             If bError Then
-                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             Else
                 g_IniPeriodoTPV = RepOneValue.ValueInteger
@@ -297,7 +297,7 @@ Public Class ReportParametersForm
             If DateValue.ValueDecimal < TerminalValue.ValueDecimal Then bError = True
             If EmployeeValue.ValueInteger < ShiftValue.ValueInteger Then bError = True
             If bError Then
-                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             Else
                 g_Importe = TerminalValue.ValueDecimal
@@ -325,7 +325,7 @@ Public Class ReportParametersForm
             End If
 
             If bError Then
-                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             Else
                 r_zEUsuarioCriteries.OpeningTotal = StartTerminalValue.ValueDecimal
@@ -364,7 +364,7 @@ Public Class ReportParametersForm
             If SeriesValue.Text = "" Then bError = True
 
             If bError Then
-                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                zInterCU.MessageBoxOk(Traduc(10818), System.Windows.Forms.MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                 Exit Sub
             Else
                 r_zEUsuarioCriteries.Notes = SeriesValue.Text.Trim

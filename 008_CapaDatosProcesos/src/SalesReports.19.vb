@@ -89,7 +89,7 @@ Partial Public Class SalesReports
                 Else
                     mensaje = msgIntermedio
                 End If
-                CapaUtil.zInterCU.MessageBoxOk(mensaje, MessageBoxIcon.Hand, CType(1, CapaUtil.MessageBoxStyles.EstiloBasico), 0, False)
+                CapaUtil.zInterCU.MessageBoxOk(mensaje, MessageBoxIcon.Hand, CType(1, CapaUtil.zMsgBox.EstiloBasico), 0, False)
                 ' On failure the report is still bound, with an empty table and blank subfamily
                 ' descriptions, so it opens empty instead of showing partial figures.
                 AsignarParametro("DescSubFamIni", " ", True)

@@ -294,7 +294,7 @@ Partial Public Class SepaDebitFileExporter
                                    MessageBoxButtons.YesNo,
                                    MessageBoxIcon.Question,
                                    MessageBoxDefaultButton.Button2, Contestacion,
-                                   MessageBoxStyles.EstiloBasico.Pregunta, 0, False)
+                                   zMsgBox.EstiloBasico.Medio, 0, False)
             If Contestacion <> DialogResult.Yes Then
                 sMsg = Traduc(21918) 'No se ha generado remesa. Operación cancelada por el usuario
                 Return sMsg

@@ -119,7 +119,7 @@ Partial Public Class StockSummaryBuilder
 			' PrecioCosteActualizar set to 'True'. One such header is enough to warn and stop.
 			Adaptador.Fill(b_AlbaranesC_Cabecera, "*", "AlbaranesC_Cabecera", "PrecioCosteActualizar = 'True'", "Serie_Albaran,Codigo", False, True, "")
 			If b_AlbaranesC_Cabecera.Rows.Count > 0 Then
-				zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(21196), Traducs.Traducs.Traduc(5224), MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+				zInterCU.MessageBoxRENVEREL(Traducs.Traducs.Traduc(21196), Traducs.Traducs.Traduc(5224), MessageBoxButtons.OK, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button1, zMsgBox.EstiloBasico.Medio, 0, False)
 				' Leaving here happens after every stock, cost and lot total has been cleared and
 				' initial stocks replayed, so those tables stay in that state until a run gets
 				' past this check.
@@ -140,13 +140,13 @@ Partial Public Class StockSummaryBuilder
 					' An error from one note is shown and the loop goes on with the next, so one
 					' run can raise several messages.
 					If MensError <> "" Then
-						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 					End If
 				End If
 			End With
 		Next
 		If Not AlbaranesCPost.xzz Then
-			zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(8738), MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+			zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(8738), MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 		End If
 
 
@@ -166,7 +166,7 @@ Partial Public Class StockSummaryBuilder
 			If ClaseTraspasoAlm.Leer(FechaTraspaso) Then
 				MensError = ClaseTraspasoAlm.akhn(True)
 				If MensError <> "" Then
-					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
 			End If
 		Next
@@ -185,7 +185,7 @@ Partial Public Class StockSummaryBuilder
 			If ClaseRegularizac.Leer(FechaRegulariz) Then
 				MensError = ClaseRegularizac.ajfn(True)
 				If MensError <> "" Then
-					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
 			End If
 		Next
@@ -204,7 +204,7 @@ Partial Public Class StockSummaryBuilder
 			If ClaseFabricac.Leer(FechaFabric) Then
 				MensError = ClaseFabricac.aigt(True)
 				If MensError <> "" Then
-					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
 			End If
 		Next
@@ -223,7 +223,7 @@ Partial Public Class StockSummaryBuilder
 			If ClaseLtsTraspas.Leer(FechaLoteTrasp) Then
 				MensError = ClaseLtsTraspas.aiqo(True)
 				If MensError <> "" Then
-					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
 			End If
 		Next
@@ -245,7 +245,7 @@ Partial Public Class StockSummaryBuilder
 				If AlbVtasPost.Leer(ClaveAlbaranVta, NumAlbaranVta) Then
 					MensError = AlbVtasPost.ggu(True)
 					If MensError <> "" Then
-						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 					End If
 				End If
 			End With
@@ -479,13 +479,13 @@ Partial Public Class StockSummaryBuilder
 				If AlbaranesCPost.Leer(ClaveAlbaran, NumAlbaran) Then
 					MensError = AlbaranesCPost.xzo(ArticulosAfectados)
 					If MensError <> "" Then
-						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 					End If
 				End If
 			End With
 		Next
 		If Not AlbaranesCPost.xzz Then
-			zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(8738), MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+			zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(8738), MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 		End If
 
 
@@ -498,7 +498,7 @@ Partial Public Class StockSummaryBuilder
 			If TraspAlmacenesCPost.Leer(FechaTraspaso) Then
 				MensError = TraspAlmacenesCPost.akho(ArticulosAfectados)
 				If MensError <> "" Then
-					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
 			End If
 		Next
@@ -513,7 +513,7 @@ Partial Public Class StockSummaryBuilder
 			If RegularizPost.Leer(FechaRegulariz) Then
 				MensError = RegularizPost.ajfo(ArticulosAfectados)
 				If MensError <> "" Then
-					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
 			End If
 		Next
@@ -529,7 +529,7 @@ Partial Public Class StockSummaryBuilder
 				If AlbVtasPost.Leer(ClaveAlbaranVta, NumAlbaranVta) Then
 					MensError = AlbVtasPost.ggv(ArticulosAfectados)
 					If MensError <> "" Then
-						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
+						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 					End If
 				End If
 			End With

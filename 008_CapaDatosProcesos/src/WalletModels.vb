@@ -396,8 +396,7 @@ Public Class WalletModels
     End Class
 
     ''' <summary>
-    ''' All members are private fields with no accessors, so they can only be reached from inside
-    ''' this class.
+    ''' The outcome of one API call: the expected data or the error answer, with its HTTP code.
     ''' </summary>
     Public Class PairHolder(Of TFirst, TSecond)
         Private _success As Boolean
@@ -405,6 +404,61 @@ Public Class WalletModels
         Private _first As TFirst
         Private _second As TSecond
         Private _message As String
+
+        ''' <summary>
+        ''' True when the call answered with the data expected (Datos); False with DatosError or
+        ''' Traza.
+        ''' </summary>
+        Public Property Correcto As Boolean
+            Get
+                Return _success
+            End Get
+            Set(value As Boolean)
+                _success = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The HTTP status code of the answer.
+        ''' </summary>
+        Public Property Codigo As Integer
+            Get
+                Return _code
+            End Get
+            Set(value As Integer)
+                _code = value
+            End Set
+        End Property
+
+        Public Property Datos As TFirst
+            Get
+                Return _first
+            End Get
+            Set(value As TFirst)
+                _first = value
+            End Set
+        End Property
+
+        Public Property DatosError As TSecond
+            Get
+                Return _second
+            End Get
+            Set(value As TSecond)
+                _second = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' What went wrong when the answer could not be read (network, timeout, unreadable body).
+        ''' </summary>
+        Public Property Traza As String
+            Get
+                Return _message
+            End Get
+            Set(value As String)
+                _message = value
+            End Set
+        End Property
     End Class
 
     ''' <summary>

@@ -284,7 +284,7 @@ Partial Public Class DeliveryNoteInvoicer
                 ' A failed registration is shown and recorded, but the invoice stays saved and
                 ' processing goes on.
                 If Not FiscalRegistry.vri(docActu.guc.Serie, docActu.guc.Numero, mensError, True) Then
-                    CapaUtil.zInterCU.MessageBoxOk(mensError, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                    CapaUtil.zInterCU.MessageBoxOk(mensError, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                     errores = errores & mensError
                 End If
 
@@ -300,7 +300,7 @@ Partial Public Class DeliveryNoteInvoicer
                         Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.guc.Serie, docActu.guc.Numero_Documento, pagos, docActu.guc.Codigo_Cliente, docActu.guc.Numero, docActu.guc.Empleado_Cierre)
                         If ErrorUp <> "" Then
                             docActu.gvd()
-                            CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                            CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                             errores = ErrorUp
                         End If
                     End If
@@ -423,7 +423,7 @@ Partial Public Class DeliveryNoteInvoicer
                     Dim MensError As String = ""
 
                     If Not FiscalRegistry.vri(docActu.guc.Serie, docActu.guc.Numero, MensError, True) Then
-                        CapaUtil.zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                        CapaUtil.zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                         errores = errores & MensError
                     End If
 
@@ -441,7 +441,7 @@ Partial Public Class DeliveryNoteInvoicer
                             Dim ErrorUp As String = aigx(estruct._printAfterSave, docActu.guc.Serie, docActu.guc.Numero_Documento, pagos, docActu.guc.Codigo_Cliente, docActu.guc.Numero, docActu.guc.Empleado_Cierre)
                             If ErrorUp <> "" Then
                                 docActu.gvd()
-                                CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, MessageBoxStyles.EstiloBasico.Aceptar, 0, False)
+                                CapaUtil.zInterCU.MessageBoxOk(ErrorUp, MessageBoxIcon.Error, zMsgBox.EstiloBasico.Medio, 0, False)
                                 errores = ErrorUp
                             End If
                         End If

@@ -109,7 +109,7 @@ Namespace Dojo.Model
         ReadOnly Property TipoOperacion() As PaymentGatewayManager.Operacion
             Get
                 If transactionType = "SALE" Then
-                    Return PaymentGatewayManager.Operacion.ventaNormal
+                    Return PaymentGatewayManager.Operacion.Venta
                 ElseIf transactionType = "REFUND" Then
                     Return PaymentGatewayManager.Operacion.devolucion
                 Else
