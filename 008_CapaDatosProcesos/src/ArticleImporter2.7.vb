@@ -897,10 +897,10 @@ Partial Public Class ArticleImporter2
                                 If CrearDepartamento Then
                                     If idDepartamento > 0 Then
                                         fGrabarDepartamento.Nuevo(idDepartamento)
-                                        fGrabarDepartamento.FdeDatosGrabaBasicos.Descripcion = String.Format(Traducs.Traducs.Traduc(7594), idDepartamento.ToString)
-                                        fGrabarDepartamento.FdeDatosGrabaBasicos.Descripcion_Abreviada = String.Format(Traducs.Traducs.Traduc(7595), idDepartamento.ToString)
-                                        fGrabarDepartamento.FdeDatosGrabaBasicos.Nivel_Impresion = Decimal.One
-                                        fGrabarDepartamento.FdeDatosGrabaBasicos.Tipo_Agrupacion_General = Decimal.One
+                                        fGrabarDepartamento.CurrentRow.Descripcion = String.Format(Traducs.Traducs.Traduc(7594), idDepartamento.ToString)
+                                        fGrabarDepartamento.CurrentRow.Descripcion_Abreviada = String.Format(Traducs.Traducs.Traduc(7595), idDepartamento.ToString)
+                                        fGrabarDepartamento.CurrentRow.Nivel_Impresion = Decimal.One
+                                        fGrabarDepartamento.CurrentRow.Tipo_Agrupacion_General = Decimal.One
                                         fGrabarDepartamento.RellenaNulosCabecera()
                                         If fGrabarDepartamento.Grabar(False, True, True, True) Then
                                             fDepartamentos = lDepartamentos.NewDepartamentosRow

@@ -297,10 +297,10 @@ Partial Public Class ArticleImporter2
                                 departamento.Nuevo(codDepartamento)
                                 ' A created department gets descriptions built from its code,
                                 ' print level 1 and grouping type 1.
-                                departamento.Cabecera.Descripcion = String.Format(Traduc(7594), codDepartamento.ToString)
-                                departamento.Cabecera.Descripcion_Abreviada = String.Format(Traduc(7595), codDepartamento.ToString)
-                                departamento.Cabecera.Nivel_Impresion = 1
-                                departamento.Cabecera.Tipo_Agrupacion_General = 1
+                                departamento.CurrentRow.Descripcion = String.Format(Traduc(7594), codDepartamento.ToString)
+                                departamento.CurrentRow.Descripcion_Abreviada = String.Format(Traduc(7595), codDepartamento.ToString)
+                                departamento.CurrentRow.Nivel_Impresion = 1
+                                departamento.CurrentRow.Tipo_Agrupacion_General = 1
 
                                 departamento.RellenaNulosCabecera()
                                 If departamento.Grabar(False, True, True, True) Then
@@ -902,10 +902,10 @@ Partial Public Class ArticleImporter2
                             If crearDepartamento Then
                                 If codDepartamento > 0 Then
                                     departamento.Nuevo(codDepartamento)
-                                    departamento.Cabecera.Descripcion = String.Format(Traduc(7594), codDepartamento.ToString)
-                                    departamento.Cabecera.Descripcion_Abreviada = String.Format(Traduc(7595), codDepartamento.ToString)
-                                    departamento.Cabecera.Nivel_Impresion = 1
-                                    departamento.Cabecera.Tipo_Agrupacion_General = 1
+                                    departamento.CurrentRow.Descripcion = String.Format(Traduc(7594), codDepartamento.ToString)
+                                    departamento.CurrentRow.Descripcion_Abreviada = String.Format(Traduc(7595), codDepartamento.ToString)
+                                    departamento.CurrentRow.Nivel_Impresion = 1
+                                    departamento.CurrentRow.Tipo_Agrupacion_General = 1
 
                                     departamento.RellenaNulosCabecera()
                                     If departamento.Grabar(False, True, True, True) Then

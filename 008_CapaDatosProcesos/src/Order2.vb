@@ -608,7 +608,7 @@ Partial Public Class Order2
    ''' the number given. When listaLinsTraspaso is not Nothing, it collects origin and destination
    ''' numbers for rows with Uds_Impre_Cocina above 0.
    ''' </summary>
-   Public Sub TraspasoRecibirLinea(ComandaOrigen As Order2, LineaComanda As CapaDatos.DsComandas.Comandas_LineasRow, IvaIncluidoOriginal As Boolean, CodIvaDestino As Decimal, IvaDestino As Decimal, SubmesaDestino As Integer, ByRef listaLinsTraspaso As List(Of CapaDatosProcesos.ClienteWCFCocina.ICocinaInfoTrapasoLinTraspaso), numLineaDestinoFrozada As Decimal, ByRef numLineaDestino As Integer)
+   Public Sub TraspasoRecibirLinea(ComandaOrigen As Order2, LineaComanda As CapaDatos.DsComandas.Comandas_LineasRow, IvaIncluidoOriginal As Boolean, CodIvaDestino As Decimal, IvaDestino As Decimal, SubmesaDestino As Integer, ByRef listaLinsTraspaso As List(Of CapaDatosCocina.ICocina.InfoTrapaso.LinTraspaso), numLineaDestinoFrozada As Decimal, ByRef numLineaDestino As Integer)
 
       If ComandaOrigen IsNot Nothing AndAlso ComandaOrigen.HayDatos AndAlso LineaComanda IsNot Nothing Then
          Dim nuevaLinea As CapaDatos.DsComandas.Comandas_LineasRow = DirectCast(Lin(Tabla.Lineas).NewRow(), CapaDatos.DsComandas.Comandas_LineasRow)
@@ -662,7 +662,7 @@ Partial Public Class Order2
          ' by one below with their menu numbers. Only rows with Uds_Impre_Cocina above 0 enter the
          ' list.
          If listaLinsTraspaso IsNot Nothing AndAlso LineaComanda.Tipo_Desglose <> 1 AndAlso LineaComanda.Uds_Impre_Cocina > 0 Then
-            listaLinsTraspaso.Add(New CapaDatosProcesos.ClienteWCFCocina.ICocinaInfoTrapasoLinTraspaso() With {.LinOrigen = CInt(LineaComanda.Linea), .LinMenuOrgen = 0, .LinDestino = CInt(nuevaLinea.Linea), .LinMenuDestino = 0})
+            listaLinsTraspaso.Add(New CapaDatosCocina.ICocina.InfoTrapaso.LinTraspaso() With {.LinOrigen = CInt(LineaComanda.Linea), .LinMenuOrgen = 0, .LinDestino = CInt(nuevaLinea.Linea), .LinMenuDestino = 0})
          End If
 
          ' Returned only after the row was added, so the caller can look it up.
@@ -716,7 +716,7 @@ Partial Public Class Order2
             Next
 
             If listaLinsTraspaso IsNot Nothing AndAlso menuOrigen.Uds_Impre_Cocina > 0 Then
-               listaLinsTraspaso.Add(New CapaDatosProcesos.ClienteWCFCocina.ICocinaInfoTrapasoLinTraspaso() With {.LinOrigen = CInt(menuOrigen.Linea_Comanda), .LinMenuOrgen = CInt(menuOrigen.Linea), .LinDestino = CInt(menuNuevo.Linea_Comanda), .LinMenuDestino = CInt(menuNuevo.Linea)})
+               listaLinsTraspaso.Add(New CapaDatosCocina.ICocina.InfoTrapaso.LinTraspaso() With {.LinOrigen = CInt(menuOrigen.Linea_Comanda), .LinMenuOrgen = CInt(menuOrigen.Linea), .LinDestino = CInt(menuNuevo.Linea_Comanda), .LinMenuDestino = CInt(menuNuevo.Linea)})
             End If
          Next
 

@@ -333,7 +333,7 @@ Partial Public Class OrderEntry
                 End If
             End If
 
-            Dim LineasBarra As New List(Of ICocinaInfoTrapasoLinTraspaso)
+            Dim LineasBarra As New List(Of CapaDatosCocina.ICocina.InfoTrapaso.LinTraspaso)
 
             TpvAlQueTranferir.msq()
 

@@ -650,7 +650,7 @@ Partial Public Class OrderEntry
     Public Delegate Sub ExecuteHandler()
     Public Delegate Sub AmountLabelHandler(ByVal amount As Decimal, ByVal text As String)
     Public Delegate Sub RestartHandler()
-    Public Delegate Sub KitchenEmissionHandler(ByVal ds As CapaDatosProcesos.ClienteWCFCocina.DsEmisionCocina)
+    Public Delegate Sub KitchenEmissionHandler(ByVal ds As CapaDatosCocina.DsEmisionCocina)
     Public Delegate Sub BarNotifiedHandler(ByVal text As String, ByVal amount As Decimal)
     Public Delegate Sub ReservationLinkedHandler(ByVal table As DataTable, ByVal index As Integer, ByVal isNew As Boolean, ByVal required As Boolean, ByRef selected As Integer, ByRef accepted As Boolean)
     Public Delegate Sub IndexActionHandler(ByVal index As Integer)

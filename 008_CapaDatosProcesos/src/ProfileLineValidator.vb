@@ -17,23 +17,23 @@ Partial Public Class ProfileLineValidator
                 ' copies its display and grouping settings.
                 Dim DtDepart As New DepartmentLookup(True, False)
                 If DtDepart.Leer(Departamentos_Perfiles.Cod_Departamento) Then
-                    Departamentos_Perfiles.Descripcion = DtDepart.Departamentos.Descripcion
-                    Departamentos_Perfiles.Color_Fondo = DtDepart.Departamentos.Color_Fondo
-                    Departamentos_Perfiles.Color_Letra = DtDepart.Departamentos.Color_Letra
-                    Departamentos_Perfiles.Desc_Grafico_Lin1 = DtDepart.Departamentos.Desc_Grafico_Lin1
-                    Departamentos_Perfiles.Desc_Grafico_Lin2 = DtDepart.Departamentos.Desc_Grafico_Lin2
-                    Departamentos_Perfiles.Desc_Grafico_Lin3 = DtDepart.Departamentos.Desc_Grafico_Lin3
-                    Departamentos_Perfiles.Descripcion_Abreviada = DtDepart.Departamentos.Descripcion_Abreviada
-                    Departamentos_Perfiles.Nivel_Impresion = DtDepart.Departamentos.Nivel_Impresion
-                    Departamentos_Perfiles.Ruta_Grafico = DtDepart.Departamentos.Ruta_Grafico
-                    Departamentos_Perfiles.Tipo_Agrupacion_General = DtDepart.Departamentos.Tipo_Agrupacion_General
-                    Departamentos_Perfiles.Con_Subdepartamentos = DtDepart.Departamentos.Con_SubDepartamentos
-                    Departamentos_Perfiles.Tamanyo_Plus = DtDepart.Departamentos.Tamanyo_PLUs
+                    Departamentos_Perfiles.Descripcion = DtDepart.CurrentRow.Descripcion
+                    Departamentos_Perfiles.Color_Fondo = DtDepart.CurrentRow.Color_Fondo
+                    Departamentos_Perfiles.Color_Letra = DtDepart.CurrentRow.Color_Letra
+                    Departamentos_Perfiles.Desc_Grafico_Lin1 = DtDepart.CurrentRow.Desc_Grafico_Lin1
+                    Departamentos_Perfiles.Desc_Grafico_Lin2 = DtDepart.CurrentRow.Desc_Grafico_Lin2
+                    Departamentos_Perfiles.Desc_Grafico_Lin3 = DtDepart.CurrentRow.Desc_Grafico_Lin3
+                    Departamentos_Perfiles.Descripcion_Abreviada = DtDepart.CurrentRow.Descripcion_Abreviada
+                    Departamentos_Perfiles.Nivel_Impresion = DtDepart.CurrentRow.Nivel_Impresion
+                    Departamentos_Perfiles.Ruta_Grafico = DtDepart.CurrentRow.Ruta_Grafico
+                    Departamentos_Perfiles.Tipo_Agrupacion_General = DtDepart.CurrentRow.Tipo_Agrupacion_General
+                    Departamentos_Perfiles.Con_Subdepartamentos = DtDepart.CurrentRow.Con_SubDepartamentos
+                    Departamentos_Perfiles.Tamanyo_Plus = DtDepart.CurrentRow.Tamanyo_PLUs
 
                     ' Subdepartment rows are only added, with LineaDepar pointing at this
                     ' department line, and only when the department is marked as having
                     ' subdepartments.
-                    If DtDepart.Departamentos.Con_SubDepartamentos Then 'AÑADIMOS SUBDEPARTAMENTOS DEL DEPARTAMENTO INTRODUCIDO
+                    If DtDepart.CurrentRow.Con_SubDepartamentos Then 'AÑADIMOS SUBDEPARTAMENTOS DEL DEPARTAMENTO INTRODUCIDO
                         Dim nLin As Decimal = 0
                         Dim nLinActual As Decimal = 0
                         Dim nPosicion As Decimal = 0
@@ -174,7 +174,7 @@ Partial Public Class ProfileLineValidator
                 ' Descripcion is copied before the other checks, so it is set even when the link
                 ' is then rejected.
                 If DtSubDepart.Leer(DtDepartAsociados_PA.SubDepartamento) Then
-                    DtDepartAsociados_PA.Descripcion = DtSubDepart.Departamentos.Descripcion
+                    DtDepartAsociados_PA.Descripcion = DtSubDepart.CurrentRow.Descripcion
                     ' A department cannot be its own subdepartment. The comparison uses
                     ' Departamento, which the LineaDepar step fills.
                     If DtDepartAsociados_PA.Departamento = DtDepartAsociados_PA.SubDepartamento Then
@@ -183,7 +183,7 @@ Partial Public Class ProfileLineValidator
                     ' The empty-message guard keeps the same-code message as the one reported. A
                     ' department that itself has subdepartments cannot be linked as a
                     ' subdepartment.
-                    If DtSubDepart.Departamentos.Con_SubDepartamentos = True And MsgError = "" Then
+                    If DtSubDepart.CurrentRow.Con_SubDepartamentos = True And MsgError = "" Then
                         MsgError = Traduc(8552) '"No puede añadir un Subdepartamento, si éste tiene subdepartamentos asociados."
                     End If
                     ' The parent link is checked only when the earlier checks passed, because the

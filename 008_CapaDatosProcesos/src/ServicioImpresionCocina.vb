@@ -54,7 +54,7 @@ Partial Public Class ServicioImpresionCocina
         Dim nivelesModificadas As SortedSet(Of Decimal)
         Dim nivelesBorradas As SortedSet(Of Decimal)
 
-        Dim dsCocina As DsCocina
+        Dim dsCocina As CapaDatosCocina.DsCocina
         Dim idEnvio As Integer
         Dim fechaEnvio As DateTime
         Dim articulos As List(Of ComandaLines.ClaveLineaComanda), menus As List(Of ComandaLines.ClaveLineaComanda)
@@ -158,7 +158,7 @@ Partial Public Class ServicioImpresionCocina
         End If
 
 
-        dsCocina = New DsCocina
+        dsCocina = New CapaDatosCocina.DsCocina
 
         idEnvio = 0
         ' Every header of this send shares one timestamp.
@@ -298,7 +298,7 @@ Partial Public Class ServicioImpresionCocina
                     Dim codigo As Integer = ResponseParser.Instancia().CodigoImpresora(impresora)
                     ' Deleted lines only exist in the previous version, so its header data is used
                     ' here, while the changed and new sections use the current version.
-                    CrearCabeceraCocina(dsCocina.Cocina_Cabecera, zClsImpresion.TiposEnvioCocina.Envio_Ventake, empleado, nombreEmpleado, comandaAnterior, idEnvio, codigo, fechaEnvio)
+                    CrearCabeceraCocina(dsCocina.Cocina_Cabecera, zClsImpresion.TiposEnvioCocina.Anulacion, empleado, nombreEmpleado, comandaAnterior, idEnvio, codigo, fechaEnvio)
                 End If
 
             Next
@@ -392,7 +392,7 @@ Partial Public Class ServicioImpresionCocina
 
                 If dsCocina.Cocina_Nivel.Select(String.Format("Id={0}", idEnvio)).Length > 0 Then
                     Dim codigo As Integer = ResponseParser.Instancia().CodigoImpresora(impresora)
-                    CrearCabeceraCocina(dsCocina.Cocina_Cabecera, zClsImpresion.TiposEnvioCocina.Envio_Roomservice, empleado, nombreEmpleado, comandaActual, idEnvio, codigo, fechaEnvio)
+                    CrearCabeceraCocina(dsCocina.Cocina_Cabecera, zClsImpresion.TiposEnvioCocina.Cambio, empleado, nombreEmpleado, comandaActual, idEnvio, codigo, fechaEnvio)
                 End If
 
             Next
@@ -505,7 +505,7 @@ Partial Public Class ServicioImpresionCocina
 
                 If dsCocina.Cocina_Nivel.Select(String.Format("Id={0}", idEnvio)).Length > 0 Then
                     Dim codigo As Integer = ResponseParser.Instancia().CodigoImpresora(impresora)
-                    CrearCabeceraCocina(dsCocina.Cocina_Cabecera, zClsImpresion.TiposEnvioCocina.Envio_Comanda_Normal, empleado, nombreEmpleado, comandaActual, idEnvio, codigo, fechaEnvio)
+                    CrearCabeceraCocina(dsCocina.Cocina_Cabecera, zClsImpresion.TiposEnvioCocina.Normal, empleado, nombreEmpleado, comandaActual, idEnvio, codigo, fechaEnvio)
                 End If
 
             Next
@@ -522,7 +522,7 @@ Partial Public Class ServicioImpresionCocina
 
     End Function
 
-    Private Sub CreaLineaEnvioCocina(pComan As Order2, pLinea As DsComandas.Comandas_LineasRow, ByRef pDsCocina As DsCocina, pId As Integer, pNivel As Integer, pDestacar As Boolean, pCambio As Boolean, pSustituta As Boolean, pEsCambioUnidades As Boolean, pUnidadesEnComanda As Decimal)
+    Private Sub CreaLineaEnvioCocina(pComan As Order2, pLinea As DsComandas.Comandas_LineasRow, ByRef pDsCocina As CapaDatosCocina.DsCocina, pId As Integer, pNivel As Integer, pDestacar As Boolean, pCambio As Boolean, pSustituta As Boolean, pEsCambioUnidades As Boolean, pUnidadesEnComanda As Decimal)
 
         Dim lineaEnvio As Decimal = pLinea.Linea
         Dim lineaSustituida As Decimal = 0
@@ -538,12 +538,12 @@ Partial Public Class ServicioImpresionCocina
         ' Negative differences are not filtered here.
         If unidades = 0 Then Return
 
-        Dim lineaCocina As DsCocina.Cocina_LineasRow
+        Dim lineaCocina As CapaDatosCocina.DsCocina.Cocina_LineasRow
 
         ' Level rows are keyed by Id and Nivel, so the row is only added the first time a pair is
         ' used. Adding the same pair twice would break the key.
         If pDsCocina.Cocina_Nivel.FindByIdNivel(pId, pNivel) Is Nothing Then
-            Dim nivelCocina As DsCocina.Cocina_NivelRow
+            Dim nivelCocina As CapaDatosCocina.DsCocina.Cocina_NivelRow
             nivelCocina = pDsCocina.Cocina_Nivel.NewCocina_NivelRow
             nivelCocina.Id = pId : nivelCocina.Nivel = pNivel
             pDsCocina.Cocina_Nivel.AddCocina_NivelRow(nivelCocina)
@@ -640,7 +640,7 @@ Partial Public Class ServicioImpresionCocina
         ' pack line, and menu supplements are left out.
         For Each suplemento As DsComandas.Comandas_SuplementosRow In pComan.Lin(4).Select(String.Format("Linea_Comandas = {0} AND Linea_Desglose = 0 AND Suplemento_De_Menu = False", pLinea.Linea), _ordenLineas)
 
-            Dim suplementoCocina As DsCocina.Cocina_SuplementosRow = pDsCocina.Cocina_Suplementos.AddCocina_SuplementosRow(pId, lineaCocina.Linea, suplemento.Linea, suplemento.Unidades, suplemento.Descripcion_Cocina)
+            Dim suplementoCocina As CapaDatosCocina.DsCocina.Cocina_SuplementosRow = pDsCocina.Cocina_Suplementos.AddCocina_SuplementosRow(pId, lineaCocina.Linea, suplemento.Linea, suplemento.Unidades, suplemento.Descripcion_Cocina)
 
             For Each comentario As DsComandas.Comandas_ComentariosRow In pComan.Lin(2).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = {1} AND Linea_Desglose = {2}", pLinea.Linea, 3, suplemento.Linea), _ordenComentarios)
                 pDsCocina.Cocina_Comentarios_Suplementos.AddCocina_Comentarios_SuplementosRow(pId, lineaCocina.Linea, suplementoCocina.Linea, comentario.Linea, comentario.Unidades, comentario.Descripcion)
