@@ -18,16 +18,11 @@ Partial Class AmountEntryForm
         '
         'Calculator
         '
-        Me.Calculator.Entrada = ""
-        Me.Calculator.EsValor = False
+        Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(0, -1)
         Me.Calculator.Name = "Calculator"
-        Me.Calculator.RutaImagenes = Nothing
-        Me.Calculator.ShowDecimal = False
         Me.Calculator.Size = New System.Drawing.Size(213, 266)
         Me.Calculator.TabIndex = 0
-        Me.Calculator.Valor = Nothing
-        Me.Calculator.VoyConPc = False
         '
         'FirstButton
         '

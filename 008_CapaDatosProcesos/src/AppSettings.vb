@@ -106,4 +106,34 @@ Public Class AppSettings
 
     Public Shared ReadOnly Property IsReadOnlyMode As Boolean
 
+    ''' <summary>
+    ''' The VAT exemption kind (Iva.ExencionIVA) of a VAT code; 0 when it has none.
+    ''' </summary>
+    Public Shared Function GetExencionIva(ByVal CodigoIva As Decimal) As Integer
+        Return CInt(LeerValor("SELECT ExencionIVA FROM Iva WHERE Codigo = @Codigo", CodigoIva))
+    End Function
+
+    ''' <summary>
+    ''' The VAT regime an article forces (Articulos.RegimenIvaForzado); 0 when it forces none.
+    ''' </summary>
+    Public Shared Function GetForcedVatRegime(ByVal Articulo As Object) As Integer
+        Return CInt(LeerValor("SELECT RegimenIvaForzado FROM Articulos WHERE Codigo = @Codigo", Articulo))
+    End Function
+
+    ''' <summary>
+    ''' A null or missing text as "".
+    ''' </summary>
+    Public Shared Function CadenaNoNula(ByVal Cadena As Object) As String
+        If Cadena Is Nothing OrElse IsDBNull(Cadena) Then Return ""
+        Return CStr(Cadena)
+    End Function
+
+    Private Shared Function LeerValor(ByVal Consulta As String, ByVal Codigo As Object) As Object
+        Using Adaptador As New CapaUtil.zTableAdapter
+            Dim Valor As Object = Adaptador.EjecutarEscalarConParametros(Consulta, New List(Of SqlParameter) From {New SqlParameter("@Codigo", If(Codigo, DBNull.Value))})
+            If Valor Is Nothing OrElse IsDBNull(Valor) OrElse CStr(Valor).Trim = "" Then Return 0
+            Return Valor
+        End Using
+    End Function
+
 End Class

@@ -39,4 +39,9 @@ Partial Public Class BackgroundSyncJob
 
     Public Delegate Sub FinishedHandler()
     Public Delegate Sub StatusChangedHandler(status As String)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _CancellationTokenSource?.Cancel()
+        _CancellationTokenSource?.Dispose()
+    End Sub
 End Class

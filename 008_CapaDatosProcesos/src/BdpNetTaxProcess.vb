@@ -22,4 +22,9 @@ Partial Public Class BdpNetTaxProcess
     Private _started As Boolean
     Private _disposed As Boolean
     Private _lastError As String
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _process?.Dispose()
+        _disposed = True
+    End Sub
 End Class

@@ -19,16 +19,11 @@ Partial Class CalculatorForm
         '
         'Calculator
         '
-        Me.Calculator.Entrada = ""
-        Me.Calculator.EsValor = False
+        Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(0, 14)
         Me.Calculator.Name = "Calculator"
-        Me.Calculator.RutaImagenes = Nothing
-        Me.Calculator.ShowDecimal = False
         Me.Calculator.Size = New System.Drawing.Size(213, 266)
         Me.Calculator.TabIndex = 0
-        Me.Calculator.Valor = Nothing
-        Me.Calculator.VoyConPc = False
         '
         'FirstButton
         '

@@ -174,4 +174,9 @@ Partial Public Class ExternalServiceHost
         End Try
         Return ""
     End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Host?.Dispose()
+        _disposed = True
+    End Sub
 End Class

@@ -37,4 +37,8 @@ Partial Public Class CashConsole
     Private _openDrawer As Boolean
     Private _hasChanges As Boolean
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _dataSet?.Dispose()
+    End Sub
 End Class

@@ -15,4 +15,8 @@ Public Class CashDrawerJournal : Implements System.IDisposable
 
 #End Region
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _disposed = True
+    End Sub
 End Class

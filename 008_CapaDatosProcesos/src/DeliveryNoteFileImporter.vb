@@ -685,7 +685,7 @@ Partial Public Class DeliveryNoteFileImporter
                                 .Representante = salesRepCode
                                 .Producto_Servicio = 1
                                 .Codigo_Iva = CInt(vatCode)
-                                .ExencionIVA = AppSettings.GetVatExemption(vatCode)
+                                .ExencionIVA = AppSettings.GetExencionIva(vatCode)
                                 .RegimenIvaForzado = AppSettings.GetForcedVatRegime(.Articulo)
 
                                 salesNote.Lin(1).Rows.Add(lineRow)

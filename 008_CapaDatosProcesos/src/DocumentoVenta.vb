@@ -1185,7 +1185,7 @@ Partial Public Class DocumentoVenta
 
                 .LoyaltyId = LCom.LoyaltyId
 
-                .ExencionIVA = AppSettings.EsExentoIVA(.Codigo_Iva)
+                .ExencionIVA = AppSettings.GetExencionIva(.Codigo_Iva)
 
                 .Producto_Servicio = LCom.Producto_Servicio
 

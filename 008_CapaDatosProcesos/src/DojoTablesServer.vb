@@ -44,4 +44,10 @@ Partial Public Class DojoTablesServer : Implements ITablesAPIServer, IDisposable
         Private _document As DocumentHeader
     End Class
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _cancellationSource?.Dispose()
+        _lock?.Dispose()
+        _disposed = True
+    End Sub
 End Class

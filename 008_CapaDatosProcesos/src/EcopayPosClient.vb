@@ -16,4 +16,8 @@ Partial Public Class EcopayPosClient : Implements IDisposable
     Private _log As ILog             ' Log.
     Private _disposed As Boolean ' Marca si el metodo dispose ya ha sido llamado.
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _disposed = True
+    End Sub
 End Class

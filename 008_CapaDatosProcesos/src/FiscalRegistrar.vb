@@ -19,4 +19,9 @@ Public Class FiscalRegistrar : Implements System.IDisposable
   Private _disposed As Boolean
 #End Region
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _serialBalanza?.Dispose()
+        _disposed = True
+    End Sub
 End Class

@@ -51,7 +51,7 @@ Partial Public Class GatewayManager
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select("Activo = True AND Tipo = 6")
 
 				' Handy gateways get a StatusDisplayForm as Printer and Android ones a
-				' ProcessStateHolder; every block below keeps that split.
+				' TransactionForm; every block below keeps that split.
 				Dim Visapay_Sola As New PrintingGateway(row.Servidor, False, row.Descripcion, row.ReciboClienteTipoImp, row.ReciboEstablecimientoTipoImp, _log)
 
 				'Pasarela siempre con una impresora
@@ -78,7 +78,7 @@ Partial Public Class GatewayManager
 					Dim Visapay_Sola As New PrintingGateway(row.Servidor, True, row.Descripcion, row.ReciboClienteTipoImp, row.ReciboEstablecimientoTipoImp, _log)
 
 					'Pasarela siempre con una impresora
-					Visapay_Sola.Printer = New ProcessStateHolder
+					Visapay_Sola.Printer = New TransactionForm
 
 					'Abrir QR de pago previo
 					Visapay_Sola.PasarelaInitRemota()
@@ -103,7 +103,7 @@ Partial Public Class GatewayManager
 			' so a row with a port suffix never matches.
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 9 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim TefEmbedAndroid_Sola As New HttpTerminalGateway(row.Servidor, 0, True, 0, row.TipoImpresion, _log, config.GeneralConfig.PaytefHTTP_NO_TarjetaEnDevolucion)
-				TefEmbedAndroid_Sola.Printer = New ProcessStateHolder
+				TefEmbedAndroid_Sola.Printer = New TransactionForm
 				_gateways.Add(PaymentGatewayManager.TipoPasarela.PaytefHTTPDesdeAndroid, TefEmbedAndroid_Sola)
 				Exit For
 
@@ -123,7 +123,7 @@ Partial Public Class GatewayManager
 		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 11 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim Terminal_Sola As New TerminalGateway(row.Servidor, True, _log)
-				Terminal_Sola.Printer = New ProcessStateHolder()
+				Terminal_Sola.Printer = New TransactionForm()
 				_gateways.Add(PaymentGatewayManager.TipoPasarela.EcopaynetDesdeAndroid, Terminal_Sola)
 				Exit For
 
@@ -246,7 +246,7 @@ Partial Public Class GatewayManager
 		If _device.Tipo = Perifericos.IdenticadorDispositivo.TipoDispositivo.Android Then
 			For Each row As CapaDatos.DsConfigPasarelaPago.Config_VisaPayLink_HTTP_LineasRow In config.Lin(1).Select($"Activo = True AND Tipo = 31 AND Servidor = {zSQL.Cadena(_device.IP)}")
 				Dim Gestor As New TerminalGateway(row.Servidor, True, _log)
-				Gestor.Printer = New ProcessStateHolder
+				Gestor.Printer = New TransactionForm
 				_gateways.Add(PaymentGatewayManager.TipoPasarela.HoneiAndroid, Gestor)
 				Exit For
 
@@ -256,4 +256,13 @@ Partial Public Class GatewayManager
 
 	End Sub
 
+
+	Public Sub Dispose() Implements IDisposable.Dispose
+		If _gateways IsNot Nothing Then
+			For Each gateway As GatewayBase In _gateways.Values
+				gateway.Dispose()
+			Next
+		End If
+		_disposed = True
+	End Sub
 End Class

@@ -33,6 +33,26 @@ Partial Public MustInherit Class EntityBase(Of TEntity As {EntityBase(Of TEntity
     Protected MustOverride Sub RemoveRow(row As TRow)
 
 
+
+    Public Function EntityID() As Object Implements ControlFiscal.IEntity.EntityID
+        Return _entityId
+    End Function
+
+    Public Function Status() As ControlFiscal.EntityStatus Implements ControlFiscal.IEntity.Status
+        Return _status
+    End Function
+
+    Public Function ErrorMessage() As String Implements ControlFiscal.IEntity.ErrorMessage
+        Return _message
+    End Function
+
+    Public Sub SetError(sErrorMessage As String) Implements ControlFiscal.IEntity.SetError
+        _message = sErrorMessage
+    End Sub
+
+    Public Sub SetStatus(Status As ControlFiscal.EntityStatus) Implements ControlFiscal.IEntity.SetStatus
+        _status = Status
+    End Sub
 End Class
 
 Public Class DataModels

@@ -53,4 +53,8 @@ Partial Public Class GlobalPaymentClient
     End Class
 
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _disposed = True
+    End Sub
 End Class

@@ -404,4 +404,10 @@ Articulos_Perfil.Perfil = VistaJalsavelndaArticulosPerfil.Perfil And Articulos_P
     End Sub
 
 
+
+    ''' <summary>
+    ''' It holds nothing that needs releasing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class

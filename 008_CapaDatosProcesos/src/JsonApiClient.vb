@@ -13,4 +13,8 @@ Partial Public Class JsonApiClient
     Private ReadOnly _jsonSettings As JsonSerializerSettings
     Private ReadOnly _log As ILog
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _httpClient?.Dispose()
+    End Sub
 End Class

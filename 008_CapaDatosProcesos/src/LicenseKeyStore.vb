@@ -23,4 +23,9 @@ Public Class LicenseKeyStore : Implements System.IDisposable
   Private _disposed As Boolean
 #End Region
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _cliente?.Close()
+        _disposed = True
+    End Sub
 End Class

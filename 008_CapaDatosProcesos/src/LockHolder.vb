@@ -10,4 +10,14 @@ Partial Public Class LockHolder
     Private _entityLocks As List(Of zClsBloqueo)     'Bloqueos que tiene sobre los entes que controla.
     Private _disposed As Boolean                     'Indica si el objeto ha sido ya liberado.
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _ownLock?.Dispose()
+        If _entityLocks IsNot Nothing Then
+            For Each bloqueo As zClsBloqueo In _entityLocks
+                bloqueo.Dispose()
+            Next
+        End If
+        _disposed = True
+    End Sub
 End Class

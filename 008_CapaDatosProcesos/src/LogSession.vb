@@ -18,4 +18,8 @@ Partial Public Class LogSession
     Private ReadOnly _credentials As Credentials
     Private _log As ILog
     Private _disposedValue As Boolean
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _disposedValue = True
+    End Sub
 End Class

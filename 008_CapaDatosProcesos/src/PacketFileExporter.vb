@@ -24,4 +24,10 @@ Partial Public Class PacketFileExporter
         End Set
     End Property
 
+
+    ''' <summary>
+    ''' It holds nothing that needs releasing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class

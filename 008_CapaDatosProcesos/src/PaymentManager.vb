@@ -62,4 +62,8 @@ Partial Public Class PaymentManager
     Public Delegate Sub ResultHandler(value As Boolean)
     Public Delegate Sub MessageHandler(message As String)
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        disposedValue = True
+    End Sub
 End Class

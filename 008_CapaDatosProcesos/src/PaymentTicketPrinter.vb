@@ -247,4 +247,8 @@ Partial Public Class PaymentTicketPrinter
     Public Delegate Sub TicketStatusHandler(ByVal connected As Boolean)
     Public Delegate Sub TicketMessageHandler(ByVal message As String)
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _disposed = True
+    End Sub
 End Class

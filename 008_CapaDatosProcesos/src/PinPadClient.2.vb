@@ -74,4 +74,10 @@ Partial Public Class PinPadClient
     ''' </summary>
     Private Declare Ansi Function SetForegroundWindow Lib "user32.dll" (ByVal hWnd As IntPtr) As Integer
 
+
+    ''' <summary>
+    ''' It holds nothing that needs releasing.
+    ''' </summary>
+    Public Sub Dispose() Implements IDisposable.Dispose
+    End Sub
 End Class

@@ -11,4 +11,10 @@ Partial Public Class ServiceLockHolder : Implements IDisposable
     Private _secondaryLock As zClsBloqueo
     Private _disposed As Boolean
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _lock?.Dispose()
+        _secondaryLock?.Dispose()
+        _disposed = True
+    End Sub
 End Class

@@ -10,7 +10,7 @@ Partial Public Class SettingsHeaderValidator
     Protected Overrides Sub ValidarCampoCabecera(ByRef columna As DataColumn, ByRef FilaDatos As DataRow, ByRef valor As Object, ByRef msgError As String)
         ' The setting is replaced with the result of vln before the other checks run; this line
         ' never sets msgError.
-        If columna.ColumnName = "NIF_EmisorPorDefecto" Then SystemSettings.NIF_EmisorPorDefecto = AppSettings.vln(SystemSettings.NIF_EmisorPorDefecto)
+        If columna.ColumnName = "NIF_EmisorPorDefecto" Then SystemSettings.NIF_EmisorPorDefecto = AppSettings.CadenaNoNula(SystemSettings.NIF_EmisorPorDefecto)
 
         ' Only the value 3 depends on abpl; every other value passes this check.
         If columna.ColumnName = "ActivarReservas" AndAlso SystemSettings.ActivarReservas = 3 AndAlso Not AppConfiguration.abpl() Then

@@ -8,4 +8,8 @@ Public Class VisorCliente : Implements System.IDisposable
   Private _abierto As Boolean
 #End Region
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _disposed = True
+    End Sub
 End Class

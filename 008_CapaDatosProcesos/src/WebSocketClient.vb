@@ -17,4 +17,9 @@ Partial Public Class WebSocketClient
     Private _worker As Thread
     Private _disposed As Boolean
 
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Socket?.Dispose()
+        _disposed = True
+    End Sub
 End Class

@@ -34,6 +34,10 @@ Partial Public Class SessionHandle
             Return _sessionId
         End Get
     End Property
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _disposedValue = True
+    End Sub
 End Class
 
 Public Class EndpointRegistry
@@ -174,6 +178,59 @@ Partial Public Class TransactionRecord
     Private _operation As PaymentGatewayManager.Operacion
     Private _approved As Boolean
 
+
+    ' The ClearOne identifiers: terminal (Tpv), shop (Tienda) and client numbers.
+
+    Public Property TerminalNumber As Integer Implements IPaymentOperation.TerminalNumber
+        Get
+            Return _terminalId
+        End Get
+        Set(value As Integer)
+            _terminalId = value
+        End Set
+    End Property
+
+    Public Property StationNumber As Integer Implements IPaymentOperation.StationNumber
+        Get
+            Return _shopId
+        End Get
+        Set(value As Integer)
+            _shopId = value
+        End Set
+    End Property
+
+    Public Property SequenceNumber As Integer Implements IPaymentOperation.SequenceNumber
+        Get
+            Return _clientId
+        End Get
+        Set(value As Integer)
+            _clientId = value
+        End Set
+    End Property
+
+    Public Property AuthorizationCode As String Implements IPaymentOperation.AuthorizationCode
+        Get
+            Return _authorization
+        End Get
+        Set(value As String)
+            _authorization = value
+        End Set
+    End Property
+
+    Public Property ReferenceNumber As String Implements IPaymentOperation.ReferenceNumber
+        Get
+            Return _referenceCode
+        End Get
+        Set(value As String)
+            _referenceCode = value
+        End Set
+    End Property
+
+    Public ReadOnly Property Operation As PaymentGatewayManager.Operacion Implements IPaymentOperation.Operation
+        Get
+            Return _operation
+        End Get
+    End Property
 End Class
 
 Public Class RetryPolicy

@@ -9,6 +9,42 @@ Public Class TransactionForm
     Protected Delegate Sub MessageHandler(mensaje As String)
     Protected Delegate Sub ResultHandler(mostrar As Boolean, mensaje As String)
 
+
+    ''' <summary>
+    ''' The state of the operation running on a remote device, which prints its own receipts: the
+    ''' last operation, message and result are kept for whoever follows the payment.
+    ''' </summary>
+    Private _operation As PaymentGatewayManager.Operacion
+    Private _amount As Decimal
+    Private _message As String = ""
+    Private _success As Boolean
+    Private _isOpen As Boolean
+
+    Public Sub PrintOperation(ByVal operation As PaymentGatewayManager.Operacion, ByVal amount As Decimal, Optional ByVal isCopy As Boolean = False) Implements IDevicePrinter.PrintOperation
+        _operation = operation
+        _amount = amount
+    End Sub
+
+    Public Sub PrintMessage(ByVal message As String) Implements IDevicePrinter.PrintMessage
+        _message = message
+    End Sub
+
+    Public Sub ReportStatus(ByVal success As Boolean, ByVal message As String) Implements IDevicePrinter.ReportStatus
+        _success = success
+        _message = message
+    End Sub
+
+    Public ReadOnly Property IsReady As Boolean Implements IDevicePrinter.IsReady
+        Get
+            Return True
+        End Get
+    End Property
+
+    Public WriteOnly Property IsOpen As Boolean Implements IDevicePrinter.IsOpen
+        Set(value As Boolean)
+            _isOpen = value
+        End Set
+    End Property
 End Class
 
 
