@@ -44,6 +44,42 @@ Public MustInherit Class WS_Servidor
 #End Region
     Public Name As String
     Private disposedValue As Boolean
+
+    ''' <summary>
+    ''' Sets the server up on the port GetServerPort gives. Returns "" or the error, which is also
+    ''' kept in ErrorInicializacion.
+    ''' </summary>
+    Public Function Configuracion(config As IConfiguracionServicioExterno) As String Implements IBdpServicioExterno.Configuracion
+        servidorComunicaciones_Puerto = GetServerPort()
+        _webSocketServer = New WebSocketServer
+        If _webSocketServer.Setup(New SuperSocket.SocketBase.Config.RootConfig, New SuperSocket.SocketBase.Config.ServerConfig With {.Ip = "Any", .Port = servidorComunicaciones_Puerto, .Mode = SocketMode.Tcp}, New SocketServerFactory, Nothing, Nothing, Nothing, Nothing) Then
+            ErrorInicializacion = ""
+        Else
+            ErrorInicializacion = Traducs.Traducs.Traduc(16302) 'Error en la configuración del servicio
+        End If
+        Return ErrorInicializacion
+    End Function
+
+    Public Function Iniciar() As String Implements IBdpServicioExterno.Iniciar
+        If _webSocketServer Is Nothing Then
+            Dim sError As String = Configuracion(Nothing)
+            If sError <> "" Then Return sError
+        End If
+        _servicioParadoManualmente = False
+        If Not _webSocketServer.Start() Then Return Traducs.Traducs.Traduc(16303) 'Error en el inicio del servicio
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Stops the server when it runs; OnServerStopping lets the derived server close its clients
+    ''' first.
+    ''' </summary>
+    Public Function Parar() As String Implements IBdpServicioExterno.Parar
+        _servicioParadoManualmente = True
+        OnServerStopping()
+        If _webSocketServer IsNot Nothing AndAlso _webSocketServer.State = ServerState.Running Then _webSocketServer.Stop()
+        Return ""
+    End Function
     ''' <summary>
     ''' The disposedValue flag makes repeated Dispose calls no-ops; overrides should call this base
     ''' method.
