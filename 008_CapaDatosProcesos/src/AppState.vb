@@ -39,6 +39,22 @@ Public Class AppState
     End Property
 
     ''' <summary>
+    ''' Where the customers' points are kept. No file configures a separate points server, so they
+    ''' are in this installation's own database: no server path, the active connection.
+    ''' </summary>
+    Public Class PointsServerInfo
+        Public Function GetServerPath() As String
+            Return ""
+        End Function
+
+        Public Function GetConnectionString() As String
+            Return CapaUtil.zClsAplicacion.ConexionActiva.ConexSql.CadenaConexionBD()
+        End Function
+    End Class
+
+    Public Shared ReadOnly PointsServer As New PointsServerInfo
+
+    ''' <summary>
     ''' True when the process runs with administrator rights.
     ''' </summary>
     Public Shared Function IsAdmin() As Boolean

@@ -158,11 +158,11 @@ Partial Public Class TerminalMaintenanceValidator
         If Columna.ColumnName = "ServidorSQLCAT" Then
             ' The format is checked on the trimmed name, and only when the database is neither
             ' unknown nor CAT.
-            If Not AppConfiguration.IsUnknownOrCatDatabase() AndAlso Not CapaUtil.zClsAplicacion.ConexRenverel.EsFormatoMaquinaLanMto(DatosTerminal.ServidorSQLCAT.Trim) Then MsgError = Traducs.Traducs.Traduc(9004) '9004 Servidor inválido
+            If Not AppConfiguration.IsUnknownOrCatDatabase() AndAlso Not CapaUtil.zClsAplicacion.ConexBdp.EsFormatoMaquinaLanMto(DatosTerminal.ServidorSQLCAT.Trim) Then MsgError = Traducs.Traducs.Traduc(9004) '9004 Servidor inválido
         End If
 
         If Columna.ColumnName = "ServidorSQLTAC" Then
-            If Not AppConfiguration.IsUnknownOrCatDatabase() AndAlso Not CapaUtil.zClsAplicacion.ConexRenverel.EsFormatoMaquinaLanMto(DatosTerminal.ServidorSQLTAC.Trim) Then MsgError = Traducs.Traducs.Traduc(9004) '9004 Servidor inválido
+            If Not AppConfiguration.IsUnknownOrCatDatabase() AndAlso Not CapaUtil.zClsAplicacion.ConexBdp.EsFormatoMaquinaLanMto(DatosTerminal.ServidorSQLTAC.Trim) Then MsgError = Traducs.Traducs.Traduc(9004) '9004 Servidor inválido
             ' Tested on the untrimmed value, so leading or trailing blanks also fail. It is
             ' assigned after the format check, so when both fail this message is the one reported.
             If DatosTerminal.ServidorSQLTAC.Contains(" ") Then MsgError = Traducs.Traducs.Traduc(9006) '9006 El servidor de SQLPack no puede contener  blancos
