@@ -140,7 +140,7 @@ Public Class AppConfiguration
         Public Property NombreMaquinaAgenteSincronizacion As String
             Get
                 If EsSincroAgenteTerminal Then
-                    Return modDatosEntorno.NombreEquipoSincronAgenteCentral
+                    Return AppState.GeneralParams.Sincronizacion_NombreMaquinaAgente
                 Else
                     Return mNombreMaquina
                 End If
@@ -190,25 +190,25 @@ Public Class AppConfiguration
         ''' </summary>
         Public ReadOnly Property EsSincroAgenteCentral As Boolean
             Get
-                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.AgenteCentral
+                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.CentralSincronizacion
             End Get
         End Property
 
         Public ReadOnly Property EsSincroTerminal As Boolean
             Get
-                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.Terminal
+                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.TerminalSincronizacion
             End Get
         End Property
 
         Public ReadOnly Property EsSincroAgenteTerminal As Boolean
             Get
-                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.AgenteTerminal
+                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.AgenteTerminalSincronizacion
             End Get
         End Property
 
         Public ReadOnly Property EsSincroSubTerminal As Boolean
             Get
-                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.SubTerminal
+                Return TipoSincronizacion = SyncConfig.enumTipoSincronizacion.SubTerminalSincronizacion
             End Get
         End Property
         Public ReadOnly Property ExisteFicheroConfiguracion As Boolean
@@ -221,9 +221,9 @@ Public Class AppConfiguration
 
         Private ReadOnly Property rutaFichero As String
             Get
-                ' This is plain concatenation with no separator inserted. RutaInsBdpCfg must end
-                ' with a backslash, or the file name fuses with the last folder name.
-                Return RutaInsBdpCfg & "AgenteSincro.CFG"
+                ' The synchronisation agent's configuration file sits in the application's data
+                ' folder.
+                Return zClsAplicacion.Rutas.DatosAplicacion & "\AgenteSincro.CFG"
             End Get
         End Property
 

@@ -16,6 +16,7 @@ Public Class SyncConfig
     ''' </summary>
     Public Enum enumTipoSincronizacion As Integer
         NoDefinido = 0
+        AgenteTerminalSincronizacion = 1
         CentralSincronizacion = 2
         TerminalSincronizacion = 3
         SubTerminalSincronizacion = 4
