@@ -18,16 +18,11 @@ Partial Class AmountEntryForm
         '
         'Calculator
         '
-        Me.Calculator.Entrada = ""
-        Me.Calculator.EsValor = False
+        Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(0, -1)
         Me.Calculator.Name = "Calculator"
-        Me.Calculator.RutaImagenes = Nothing
-        Me.Calculator.ShowDecimal = False
         Me.Calculator.Size = New System.Drawing.Size(213, 266)
         Me.Calculator.TabIndex = 0
-        Me.Calculator.Valor = Nothing
-        Me.Calculator.VoyConPc = False
         '
         'FirstButton
         '
@@ -37,8 +32,7 @@ Partial Class AmountEntryForm
         Me.FirstButton.Size = New System.Drawing.Size(213, 29)
         Me.FirstButton.TabIndex = 5
         Me.FirstButton.Text = "EN EFECTIVO"
-        Me.FirstButton.UseVisualStyleBackColor = False
-        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResult
+        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SecondButton
         '
@@ -48,8 +42,7 @@ Partial Class AmountEntryForm
         Me.SecondButton.Size = New System.Drawing.Size(213, 29)
         Me.SecondButton.TabIndex = 6
         Me.SecondButton.Text = "CON TARJETA"
-        Me.SecondButton.UseVisualStyleBackColor = False
-        Me.SecondButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResult
+        Me.SecondButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AmountEntryForm
         '

@@ -19,16 +19,11 @@ Partial Class CalculatorForm
         '
         'Calculator
         '
-        Me.Calculator.Entrada = ""
-        Me.Calculator.EsValor = False
+        Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(0, 14)
         Me.Calculator.Name = "Calculator"
-        Me.Calculator.RutaImagenes = Nothing
-        Me.Calculator.ShowDecimal = False
         Me.Calculator.Size = New System.Drawing.Size(213, 266)
         Me.Calculator.TabIndex = 0
-        Me.Calculator.Valor = Nothing
-        Me.Calculator.VoyConPc = False
         '
         'FirstButton
         '
@@ -38,8 +33,7 @@ Partial Class CalculatorForm
         Me.FirstButton.Size = New System.Drawing.Size(213, 29)
         Me.FirstButton.TabIndex = 5
         Me.FirstButton.Text = "EN EFECTIVO"
-        Me.FirstButton.UseVisualStyleBackColor = False
-        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResult
+        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SecondButton
         '
@@ -49,8 +43,7 @@ Partial Class CalculatorForm
         Me.SecondButton.Size = New System.Drawing.Size(213, 29)
         Me.SecondButton.TabIndex = 6
         Me.SecondButton.Text = "CON TARJETA"
-        Me.SecondButton.UseVisualStyleBackColor = False
-        Me.SecondButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DialogResult
+        Me.SecondButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AmountLabel
         '

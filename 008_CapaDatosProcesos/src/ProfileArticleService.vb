@@ -495,7 +495,7 @@ Partial Public Class ProfileArticleService
         Dim tablaPerfilesEntity As New DsArticulosPerfiles.Articulos_PerfilDataTable
         ' If the read fails, the method returns a database error with no line log, and no row has
         ' been changed.
-        If Me.clsData.DatosTrans(tablaPerfilesEntity, "*", tablaPerfiles, filtro, parametros, "", False, True, "") = False Then
+        If Me.clsData.FillTable(tablaPerfilesEntity, "*", tablaPerfiles, filtro, parametros, "", False, True, "") = False Then
             Return New SalesTree(SalesTree.SalesKind.Error_en_base_de_datos)
         End If
 
@@ -808,7 +808,7 @@ Partial Public Class ProfileArticleService
             ' The department description is looked up only for a nonzero code. Code 0 yields an
             ' empty description. The lookup runs once per returned row.
             If (art.Depto_Asoc_Combinado <> 0) Then
-                combAssocDepartmentDescription = DepartmentLookup.uQuery_Departamento(art.Depto_Asoc_Combinado, False)
+                combAssocDepartmentDescription = DepartmentLookup.ObtenerDescripcion(art.Depto_Asoc_Combinado, False)
             End If
 
             Dim combAssocMaxipantallaDesc As String = ""
