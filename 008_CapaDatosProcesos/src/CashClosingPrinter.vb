@@ -70,7 +70,7 @@ Partial Public Class SalesReports3
             IMP.EscribirTexto(CStr(Parametro("DescTermIni")))
             IMP.EscribirTexto(Traduc(5891) & TURNO)
 
-            If MostrarHora Then
+            If MostrarHoraImpresion Then
                 ' This is the time of printing, not the time the shift closed.
                 IMP.EscribirTexto("HORA : " & Date.Now.ToLongTimeString)
             End If

@@ -102,7 +102,7 @@ Partial Public Class SalesReports3
                 DescTerminal = TerminalMaintenanceValidator.akeb(Terminales(rb))
                 ClsImp.EscribirTexto(DescTerminal)
 
-                If aaya Then
+                If MostrarHoraImpresion Then
                     ClsImp.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString())
                 End If
 
@@ -114,7 +114,7 @@ Partial Public Class SalesReports3
                 End If
 
                 ClsImp.EscribirTexto(VarTrabajo.Ralla)
-                ClsImp.EscribirTexto(Traducs.Traducs.Traduc(3369) & "         " & Traducs.Traducs.Traduc(4068) & "    %    " & aayk & "    " & Traducs.Traducs.Traduc(3777))
+                ClsImp.EscribirTexto(Traducs.Traducs.Traduc(3369) & "         " & Traducs.Traducs.Traduc(4068) & "    %    " & NombreImpuesto & "    " & Traducs.Traducs.Traduc(3777))
                 ClsImp.EscribirTexto(VarTrabajo.Ralla)
 
                 Dim ImpresaFecha As Boolean = False
@@ -307,9 +307,9 @@ Partial Public Class SalesReports3
                 ClsImp.EscribirTexto(Traducs.Traducs.Traduc(3777) & "     " & Cadena & " " & Cadena1 & " " & Cadena2)
                 ClsImp.EscribirTexto(VarTrabajo.Ralla)
 
-                ClsImp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6118) & aayk, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
+                ClsImp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6118) & NombreImpuesto, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 ClsImp.EscribirTexto(" ")
-                ClsImp.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(12974) & " " & aayk & "     TOTAL")
+                ClsImp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(12974) & " " & NombreImpuesto & "     TOTAL")
 
                 ' Per-rate summary from a separate table, ordered by rate (Numerico1). The TOTAL
                 ' column is Numerico2 + Numerico3.
@@ -329,9 +329,9 @@ Partial Public Class SalesReports3
             ' Pié del informe: total general de todos los terminales
             If NumTerminales > 0 Then
                 ClsImp.EscribirTexto(zFormatStr.sString("TOTAL GENERAL", VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
-                ClsImp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6118) & aayk, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
+                ClsImp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6118) & NombreImpuesto, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 ClsImp.EscribirTexto(" ")
-                ClsImp.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & aayk & "     TOTAL")
+                ClsImp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto & "     TOTAL")
 
                 ' No sort order is given, so rates print in table order.
                 For Each totIva As CapaDatosProcesos.DsInformes.IvaRow In azdp.Select()

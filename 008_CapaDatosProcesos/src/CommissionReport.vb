@@ -60,7 +60,7 @@ Partial Public Class SalesReports3
                 printer.EscribirTexto(Traducs.Traducs.Traduc(13614) & CStr(Parametro("TerminalFinal")))
                 printer.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
-            If aaya Then
+            If MostrarHoraImpresion Then
                 printer.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
             If numbering Then

@@ -65,7 +65,7 @@ Partial Public Class SalesReports3
                 ImpresionGeneral.EscribirTexto(Parametro("DescTermFin"))
             End If
 
-            If _ImprimirHora Then
+            If MostrarHoraImpresion Then
                 ImpresionGeneral.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 
@@ -82,7 +82,7 @@ Partial Public Class SalesReports3
             ' line exactly.
             RaLin = VarTrabajo.Ancho - 27
 
-            If _Mostrar_Ingredientes = 1 Then
+            If CodigoODescripcion = 1 Then
                 Cadena = Traduc(3428).ToUpper
             Else
                 Cadena = Traduc(5985).ToUpper
@@ -101,12 +101,12 @@ Partial Public Class SalesReports3
             ' Rows print in Numerico1 order. An empty table prints only the rules and zero totals.
             For Each DrGeneral In DtGeneral.Select("", "Numerico1")
                 ' Cadenas
-                If _Mostrar_Ingredientes = 1 Then
+                If CodigoODescripcion = 1 Then
                     ' Mode 1 prints Numerico5 as a whole number and mode 2 prints the text in
                     ' Cadena2. Both fill the RaLin label width.
                     Cadena = sDecimal(DrGeneral.Numerico5, zFormatStr.TipoDecimales.Cero, 0, True, False, RaLin, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                If _Mostrar_Ingredientes = 2 Then
+                If CodigoODescripcion = 2 Then
                     Cadena = sString(DrGeneral.Cadena2, RaLin, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 Cadena2 = sDecimal(DrGeneral.Numerico2, zFormatStr.TipoDecimales._3, 3, True, False, 7, zFormatStr.TipoAlineado.Derecha)
@@ -137,7 +137,7 @@ Partial Public Class SalesReports3
             ImpresionGeneral.EscribirTexto(Cadena)
             Cadena = sString(Traduc(5988), VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             ImpresionGeneral.EscribirTexto(Cadena)
-            Cadena = sString(Traduc(5989) & Ticket, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+            Cadena = sString(Traduc(5989) & NombreImpuesto, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             ImpresionGeneral.EscribirTexto(Cadena)
 
             ImpresionGeneral.EscribirTexto(" ")

@@ -384,7 +384,7 @@ Partial Public Class CurrencyBreakdownForm
   Private Sub PrintBreakdown(sender As Object, e As System.EventArgs)
     ' This call and the CDec conversion run before the confirmation prompt, so they take effect
     ' even when the cashier answers No.
-    ParameterListing.aaze(CDec(CashRegisterNumber), False, 0, 0, 0, ParameterListing.PrintMode.Normal)
+    ParameterListing.ConfigurarImpresion(CDec(CashRegisterNumber), False, 0, 0, 0, ParameterListing.PrintMode.Normal)
     Dim listing As New ParameterListing
     ' The default button is No, so pressing Enter cancels. Returning here leaves nothing started
     ' on the printer.
@@ -392,7 +392,7 @@ Partial Public Class CurrencyBreakdownForm
     Dim tex As String
     Dim totalUnits As Decimal = 0
     Dim totalAmount As Decimal = 0
-    Dim printer As New zClsImpresionGeneral(PrintSettings.aijw(listing.aayb))
+    Dim printer As New zClsImpresionGeneral(PrintSettings.DatosImpresora(listing.ImpresoraListados))
     ' Every row is built to this width. The 21, 5 and 12 field widths plus two single spaces give
     ' 21+1+5+1+12 = 40.
     Dim lineWidth As Integer = 40

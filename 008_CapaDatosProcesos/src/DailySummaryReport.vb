@@ -141,7 +141,7 @@ Partial Public Class SalesReports3
                                 ' Numbers breakdown rows across all types and is never reset.
                                 IvasParaDesglosar = IvasParaDesglosar + 1
                                 AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
-                                                           TipoDocumento, 0, 0, ValorNo, "", "",
+                                                           TipoDocumento, 0, 0, NombreImpuesto, "", "",
                                                            0)
                             End If
                         Next
@@ -269,7 +269,7 @@ Partial Public Class SalesReports3
                     If vBaseImponible(I) <> 0 Then
                         IvasParaDesglosar = IvasParaDesglosar + 1
                         AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
-                                                   TipoDocumento, 0, 0, ValorNo, "", "",
+                                                   TipoDocumento, 0, 0, NombreImpuesto, "", "",
                                                    0)
                     End If
                 Next

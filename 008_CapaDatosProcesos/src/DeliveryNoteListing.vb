@@ -80,7 +80,7 @@ Partial Public Class SalesReports3
             strnumerovisible = TerminalMaintenanceValidator.akeb(CDec(Parametro("TerminalFinal")))
             InforImp.EscribirTexto(strnumerovisible)
 
-            If aaya Then
+            If MostrarHoraImpresion Then
                 InforImp.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString) 'Hora de la impresión
             End If
             ' The number shown comes from the initial terminal only, even when the range covers

@@ -82,7 +82,7 @@ Partial Public Class SalesReports3
                 nombreTerminal = TerminalMaintenanceValidator.ObtenerNombreTerminal(terminales(indice))
                 ig.EscribirTexto(nombreTerminal)
 
-                If ParamVisualizarHora Then ig.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
+                If MostrarHoraImpresion Then ig.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 
                 If hayQueNumerar Then
                     numeroListado = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
@@ -90,7 +90,7 @@ Partial Public Class SalesReports3
                 End If
 
                 ig.EscribirTexto(vt.Ralla)
-                ig.EscribirTexto(Traducs.Traducs.Traduc(5032) & "                " & Traducs.Traducs.Traduc(4068) & "   " & NombreMoneda & "     " & Traducs.Traducs.Traduc(3777) & " R " & Traducs.Traducs.Traduc(4189))
+                ig.EscribirTexto(Traducs.Traducs.Traduc(5032) & "                " & Traducs.Traducs.Traduc(4068) & "   " & NombreImpuesto & "     " & Traducs.Traducs.Traduc(3777) & " R " & Traducs.Traducs.Traduc(4189))
                 ig.EscribirTexto(vt.Ralla)
                 For Each cabecera In TablaDocumentos
                     If cabecera.Terminal = terminales(indice) Then
@@ -127,10 +127,10 @@ Partial Public Class SalesReports3
                 campo3 = zFormatStr.sDecimal(totalGeneral, zFormatStr.TipoDecimales.Dec_Moneda, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                 ig.EscribirTexto(Traducs.Traducs.Traduc(3777) & campo1 & " " & campo2 & " " & campo3)
                 ig.EscribirTexto(vt.Ralla)
-                campo1 = zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreMoneda, vt.Ancho, zFormatStr.TipoAlineado.Centro)
+                campo1 = zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 ig.EscribirTexto(campo1)
                 ig.EscribirTexto(" ")
-                ig.EscribirTexto("% " & NombreImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreMoneda)
+                ig.EscribirTexto("% " & NombreImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
                 For Each filaIva As DsInformes.IvaRow In TablaIva
                     ' Only summary rows tagged with this block's terminal are printed, and the
                     ' payment rows below follow the same rule.

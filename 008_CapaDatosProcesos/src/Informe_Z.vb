@@ -66,7 +66,7 @@ Partial Public Class CashCountReport
         Imp.EscribirTexto(Parametro("DescTermIni"))
         Imp.EscribirTexto(Traducs.Traducs.Traduc(5891) & Turno)
         ' The time shown is the moment of printing, not a time taken from the shift data.
-        If aaya Then Imp.EscribirTexto("HORA : " & Date.Now.ToLongTimeString)
+        If MostrarHoraImpresion Then Imp.EscribirTexto("HORA : " & Date.Now.ToLongTimeString)
         ' The two numbering options are independent. If both are set, two lines with the same
         ' caption print, and alTerminal holds the second value afterwards.
         If blnHayqNumerar Then

@@ -107,7 +107,7 @@ Partial Public Class SalesReports3
                 FechaT = TerminalMaintenanceValidator.akeb(term(y))
                 m_clsImpresionGeneral.EscribirTexto(FechaT)
 
-                If aaya Then
+                If MostrarHoraImpresion Then
                     '''' Se Imprime la hora
                     m_clsImpresionGeneral.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
@@ -120,7 +120,7 @@ Partial Public Class SalesReports3
                 End If
 
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
-                m_clsImpresionGeneral.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %    " & aayk & "    " & Traduc(3777))
+                m_clsImpresionGeneral.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %    " & NombreImpuesto & "    " & Traduc(3777))
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
                 Dim I As Integer
                 Dim ImprimirFecha As Boolean = False
@@ -307,9 +307,9 @@ Partial Public Class SalesReports3
                 m_clsImpresionGeneral.EscribirTexto(Traduc(3777).ToUpper & "   " & Base & "     " & Iva & " " & Total)
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
 
-                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & aayk, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
+                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & NombreImpuesto, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
                 m_clsImpresionGeneral.EscribirTexto(" ")
-                m_clsImpresionGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     " & "TOTAL")
+                m_clsImpresionGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     " & "TOTAL")
 
                 Dim R3 As DsInformes.IvaRow
                 ' Per-rate summary for this terminal, ordered by rate (Numerico1). The rate is
@@ -331,9 +331,9 @@ Partial Public Class SalesReports3
             ' is read unfiltered.
             If n > 0 Then
                 m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString("TOTAL GENERAL", Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
-                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & aayk, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
+                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & NombreImpuesto, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
                 m_clsImpresionGeneral.EscribirTexto(" ")
-                m_clsImpresionGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     " & "TOTAL")
+                m_clsImpresionGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     " & "TOTAL")
 
                 For Each R3 As DsInformes.IvaRow In azdg.Select()
                     Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Redondeo, 2, True, False, 5, _

@@ -108,7 +108,7 @@ Partial Public Class SalesReports3
                 ' terminal and reset before this row is added.
                 If terminalAnterior <> 0 And cabecera.Terminal <> terminalAnterior Then
                     For indice = 0 To 99
-                        If bases(indice) <> 0 Then TablaResumenIva.AddIvaRow(indice, zSQL.FechaMinima(), tiposIva(indice), bases(indice), cuotas(indice), 0, 0, 0, NombreMoneda, " ", " ", terminalAnterior)
+                        If bases(indice) <> 0 Then TablaResumenIva.AddIvaRow(indice, zSQL.FechaMinima(), tiposIva(indice), bases(indice), cuotas(indice), 0, 0, 0, NombreImpuesto, " ", " ", terminalAnterior)
                     Next indice
 
                     For indice = 0 To 99
@@ -230,7 +230,7 @@ Partial Public Class SalesReports3
                 ' The loop only writes totals on a terminal change, so the last terminal's totals
                 ' are written here.
                 If bases(indice) <> 0 Then
-                    TablaResumenIva.AddIvaRow(indice, zSQL.FechaMinima(), tiposIva(indice), bases(indice), cuotas(indice), 0, 0, 0, NombreMoneda, " ", " ", terminalAnterior)
+                    TablaResumenIva.AddIvaRow(indice, zSQL.FechaMinima(), tiposIva(indice), bases(indice), cuotas(indice), 0, 0, 0, NombreImpuesto, " ", " ", terminalAnterior)
                 End If
             Next
             For Each pago In pagos.Select("Terminal = " & CStr(terminalAnterior))

@@ -143,7 +143,7 @@ Partial Public Class SalesReports3
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
 
                 Texto = Traduc(5032) & "                "
-                Texto = Texto & Traduc(4068) & "   " & monedero & "     " & Traduc(3777) & " R " & Traduc(4189)
+                Texto = Texto & Traduc(4068) & "   " & NombreImpuesto & "     " & Traduc(3777) & " R " & Traduc(4189)
                 zClsImp.EscribirTexto(Texto)
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
 
@@ -215,10 +215,10 @@ Partial Public Class SalesReports3
                 'Tipos de IVA
                 'Impresion Titulo de listado
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
-                sBase = zFormatStr.sString(Traduc(6121) & monedero, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+                sBase = zFormatStr.sString(Traduc(6121) & NombreImpuesto, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 zClsImp.EscribirTexto(sBase)
                 zClsImp.EscribirTexto(" ")
-                sIVA = "% " & NombreImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & monedero
+                sIVA = "% " & NombreImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto
                 zClsImp.EscribirTexto(sIVA)
 
                 ' Summary rows carry the terminal they were built for, so each section shows only
@@ -425,7 +425,7 @@ Partial Public Class SalesReports3
                 If TerminalActual <> 0 And DtLinea.Terminal <> TerminalActual Then
                     For IvaP = 0 To 99
                         ' Only rate slots with a nonzero accumulated base become summary rows.
-                        If TotalesFp(IvaP) <> 0 Then DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, monedero, " ", " ", TerminalActual)
+                        If TotalesFp(IvaP) <> 0 Then DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, NombreImpuesto, " ", " ", TerminalActual)
                     Next
                     For IvaP = 0 To 99
                         TotalesIva(IvaP) = 0
@@ -579,7 +579,7 @@ Partial Public Class SalesReports3
             'De salida
             For IvaP = 0 To 99
                 If TotalesFp(IvaP) <> 0 Then
-                    DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, monedero, " ", " ", TerminalActual)
+                    DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, NombreImpuesto, " ", " ", TerminalActual)
                 End If
             Next
             For Each RowFp In DtFP.Select("Terminal =" & TerminalActual)

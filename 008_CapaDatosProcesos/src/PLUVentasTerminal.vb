@@ -108,7 +108,7 @@ Public Class DocumentSummaryReport
 
                 For x As Integer = 0 To 99
                     If BaseResumen(x) <> 0 Then
-                        CsResumenIva.AxGC(x, CapaUtil.zSQL.FechaMinima, IvaResumen(x), BaseResumen(x), ImporteResumen(x), 0, 0, 0, Bdp2.LibConstantes.Red, " ", " ", Terminal)
+                        CsResumenIva.AxGC(x, CapaUtil.zSQL.FechaMinima, IvaResumen(x), BaseResumen(x), ImporteResumen(x), 0, 0, 0, NombreImpuesto, " ", " ", Terminal)
                     End If
                 Next
 
@@ -296,7 +296,7 @@ Public Class DocumentSummaryReport
         'Grabamos los ivas del ultimo Terminal
         For x As Integer = 0 To 99
             If BaseResumen(x) <> 0 Then
-                CsResumenIva.AxGC(x, CapaUtil.zSQL.FechaMinima, IvaResumen(x), BaseResumen(x), ImporteResumen(x), 0, 0, 0, Bdp2.LibConstantes.Red, " ", " ", Terminal)
+                CsResumenIva.AxGC(x, CapaUtil.zSQL.FechaMinima, IvaResumen(x), BaseResumen(x), ImporteResumen(x), 0, 0, 0, NombreImpuesto, " ", " ", Terminal)
             End If
         Next
 

@@ -5,6 +5,81 @@ Partial Public Class ParameterListing
     Inherits ReportUtilCRXI.zClsListadoCrystal
 
     ''' <summary>
+    ''' How a closing's listings print. As the LeerDocumentosPorFecha option of a listing, Normal
+    ''' reads the documents by their own date (Fecha) and any other value by the system date.
+    ''' </summary>
+    Public Enum PrintMode
+        Normal = 0
+    End Enum
+
+    ' Print settings of the listings that go to a ticket printer, set by ConfigurarImpresion.
+    Public Shared ImpresoraListados As Decimal
+    Public Shared MostrarHoraImpresion As Boolean
+    Public Shared CodigoODescripcion As Decimal = 1     ' 1 lists codes, 2 descriptions
+    Public Shared ModoImpresion As PrintMode
+    Public Shared NombreImpuesto As String = ""
+    Public Shared AbreviaturaImpuesto As String = ""
+
+    Shared Sub New()
+        ' The parameter form asks through PedirValorParametro.Instancia; the listings' own search
+        ' types are answered by ParameterPrompt.
+        If PedirValorParametro.Instancia Is Nothing Then PedirValorParametro.Instancia = New ParameterPrompt
+    End Sub
+
+    ''' <summary>
+    ''' Reads the report printer, the print-time flag and the code/description choice of a terminal
+    ''' (of the general parameters when they are set to rule every terminal), and the tax names.
+    ''' A centralized closing passes its own printer, time flag and choice, which win.
+    ''' </summary>
+    Public Shared Sub ConfigurarImpresion(ByVal Terminal As Decimal, ByVal CierreCentralizado As Boolean, ByVal Impresora As Decimal, ByVal HoraInformes As Boolean, ByVal ListarPor As Decimal, ByVal Modo As PrintMode)
+        Dim Generales As New CapaDatos.DsParamGenerales.ParamGeneralesDataTable
+        Dim Terminales As New CapaDatos.DsTerminales.TerminalesDataTable
+        Using Ta As New zTableAdapter
+            Ta.Fill(Generales, "*", "ParamGenerales", "", "", True, True, "")
+            Ta.FillConParametros(Terminales, "*", "Terminales", "Codigo = @Codigo", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Terminal)}, "", True)
+        End Using
+
+        ModoImpresion = Modo
+        Dim PorTerminal As Boolean = Terminales.Rows.Count > 0
+        If Generales.Rows.Count > 0 Then
+            Dim General As CapaDatos.DsParamGenerales.ParamGeneralesRow = Generales(0)
+            If Not General.IsNull("Nombre_Impuesto_Largo") Then NombreImpuesto = General.Nombre_Impuesto_Largo
+            If Not General.IsNull("Nombre_Impuesto_Corto") Then AbreviaturaImpuesto = General.Nombre_Impuesto_Corto
+            If Not General.IsNull("Usar_ParamGeneral_ParamTerminal") AndAlso General.Usar_ParamGeneral_ParamTerminal <> 0 Then PorTerminal = False
+            If Not PorTerminal Then
+                If Not General.IsNull("Impresora_Informes") Then ImpresoraListados = General.Impresora_Informes
+                If Not General.IsNull("Hora_Informes") Then MostrarHoraImpresion = General.Hora_Informes
+                If Not General.IsNull("Informes_Codigo_Desc") Then CodigoODescripcion = General.Informes_Codigo_Desc
+            End If
+        End If
+        If PorTerminal Then
+            Dim Fila As CapaDatos.DsTerminales.TerminalesRow = Terminales(0)
+            If Not Fila.IsNull("Impresora_Informes") Then ImpresoraListados = Fila.Impresora_Informes
+            If Not Fila.IsNull("Hora_Informes") Then MostrarHoraImpresion = Fila.Hora_Informes
+            If Not Fila.IsNull("Informes_Codigo_Desc") Then CodigoODescripcion = Fila.Informes_Codigo_Desc
+        End If
+
+        If CierreCentralizado Then
+            ImpresoraListados = Impresora
+            MostrarHoraImpresion = HoraInformes
+            CodigoODescripcion = ListarPor
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Prints the listing as text on the report printer chosen by ConfigurarImpresion. Nothing
+    ''' prints when that printer is not in the Impresoras table.
+    ''' </summary>
+    Public Overrides Sub ImprimirInforme()
+        Dim Impresora As New PrintSettings
+        If Not Impresora.Leer(ImpresoraListados) Then Exit Sub
+        Dim Imp As New zClsImpresionGeneral(Impresora.Impresora)
+        Imp.IniciarDocumento()
+        ImprimirListado(New VarTrabajo, Impresora, Imp)
+        Imp.FinalizarDocumento(CInt(Val(Impresora.Impresora.Lineas_Salto_Final)))
+    End Sub
+
+    ''' <summary>
     ''' Writes the listing as text lines on a ticket printer; each report overrides it.
     ''' </summary>
     Protected Overridable Sub ImprimirListado(ByVal VTrabajo As zClsListado.VarTrabajo, ByVal Impresora As PrintSettings, ByVal ImpresionGeneral As zClsImpresionGeneral)
@@ -12,6 +87,99 @@ Partial Public Class ParameterListing
 
     Partial Public Class ParameterPrompt
         Inherits PedirValorParametro
+
+        ' Search types of the listings' parameters, above the base's basic types. The Llamada types
+        ' open their own dialogs; the Buscar types search one table, Num storing column 0 (a
+        ' code) and Txt column 1.
+        Public Shared LlamadaBuscarVentas As Integer = 100
+        Public Shared LlamadaBuscarSeriesTpv As Integer = 101
+        Public Shared LlamadaBuscarSeriesTpvTipoDoc6 As Integer = 102
+        Public Shared LlamadaBuscarBoton As Integer = 103
+        Public Shared LlamadaBuscarFormasDePago As Integer = 104
+        Public Shared LlamadaBuscarClienteSDO As Integer = 105
+        Public Shared LlamadaBuscarElementoHostelero1 As Integer = 106
+        Public Shared LlamadaBuscarElementoHostelero2 As Integer = 107
+        Public Shared BuscarTerminalesNum As Integer = 200
+        Public Shared BuscarTerminalesTxt As Integer = 201
+        Public Shared BuscarClientesNum As Integer = 202
+        Public Shared BuscarClientesTxt As Integer = 203
+        Public Shared BuscarClientesSDONum As Integer = 204
+        Public Shared BuscarClientesSDOTxt As Integer = 205
+        Public Shared BuscarSalonesNum As Integer = 206
+        Public Shared BuscarDepartamentosNum As Integer = 207
+        Public Shared BuscarDepartamentosTxt As Integer = 208
+        Public Shared BuscarCallesNum As Integer = 209
+        Public Shared BuscarCallesTxt As Integer = 210
+        Public Shared BuscarAgenciasTransporteNum As Integer = 211
+        Public Shared BuscarAgenciasTransporteTxt As Integer = 212
+        Public Shared BuscarDefinicionMenuNum As Integer = 213
+        Public Shared BuscarDefinicionMenuTxt As Integer = 214
+        Public Shared BuscarRelacionesPublicasNum As Integer = 215
+        Public Shared BuscarRelacionesPublicasTxt As Integer = 216
+        Public Shared BuscarPerfilesTerminalNum As Integer = 217
+        Public Shared BuscarMedioDeCobrosNum As Integer = 218
+        Public Shared BuscarTiposGastosNum As Integer = 219
+        Public Shared BuscarLocalesNum As Integer = 220
+        Public Shared BuscarFormasDePagoNum As Integer = 221
+        Public Shared BuscarTurnosNum As Integer = 222
+        Public Shared BuscarBonosCabeceraNum As Integer = 223
+        Public Shared BuscarRepresentantesNum As Integer = 224
+        Public Shared BuscarRepresentantesTxt As Integer = 225
+        Public Shared BuscarModistasNum As Integer = 226
+        Public Shared BuscarModistasTxt As Integer = 227
+        Public Shared BuscarComentariosNum As Integer = 228
+        Public Shared BuscarComentariosTxt As Integer = 229
+        Public Shared BuscarZonasNum As Integer = 230
+        Public Shared BuscarTiposClientesNum As Integer = 231
+        Public Shared BuscarFamiliasNum As Integer = 232
+        Public Shared BuscarFamiliasTxt As Integer = 233
+        Public Shared BuscarSubFamiliasNum As Integer = 234
+        Public Shared BuscarSubFamiliasTxt As Integer = 235
+        Public Shared BuscarAlmacenesNum As Integer = 236
+        Public Shared BuscarAlmacenesTxt As Integer = 237
+        Public Shared BuscarProveedoresNum As Integer = 238
+        Public Shared BuscarProveedoresTxt As Integer = 239
+        Public Shared BuscarPoblacionesNum As Integer = 240
+        Public Shared BuscarConceptosCajaNum As Integer = 241
+        Public Shared BuscarConceptosCajaTxt As Integer = 242
+        Public Shared BuscarTiposArticulosNum As Integer = 243
+        Public Shared BuscarMarcasNum As Integer = 244
+        Public Shared BuscarGrupoComentariosNum As Integer = 245
+        Public Shared BuscarGrupoComentariosTxt As Integer = 246
+        Public Shared BuscarArticulosNum As Integer = 247
+        Public Shared BuscarArticulosTxt As Integer = 248
+        Public Shared BuscarMotivosTraspasoNum As Integer = 249
+        Public Shared BuscarMotivosTraspasoTxt As Integer = 250
+        Public Shared BuscarTipoAlbaranCompraNum As Integer = 251
+        Public Shared BuscarDefinicionFastFoodNum As Integer = 252
+        Public Shared BuscarDefinicionFastFoodTxt As Integer = 253
+        Public Shared BuscarCamarerosNum As Integer = 254
+        Public Shared BuscarCamarerosControlPresenciaNum As Integer = 255
+        Public Shared BuscarTemporadasCodigo As Integer = 256
+        Public Shared BuscarTemporadasTxt As Integer = 257
+        Public Shared BuscarSugerenciasNum As Integer = 258
+        Public Shared BuscarSugerenciasTxt As Integer = 259
+        Public Shared BuscarPerfilSuplementosNum As Integer = 260
+        Public Shared BuscarPerfilSuplementosTxt As Integer = 261
+        Public Shared BuscarPlantillasPedAlbaNum As Integer = 262
+        Public Shared BuscarDefinicionPacksNum As Integer = 263
+        Public Shared BuscarDefinicionPacksTxt As Integer = 264
+        Public Shared BuscarGruposTerminalesNum As Integer = 265
+        Public Shared BuscarMotivosModificacionControlPresenciaTxt As Integer = 266
+
+        ''' <summary>
+        ''' The Llamada types open dialogs of their own; without them a code is asked as a number
+        ''' and anything else as text. Every other type is returned as it is.
+        ''' </summary>
+        Public Shared Function ConvertirTipoSinLlamadaManual(ByVal iTipo As Integer) As Integer
+            If iTipo = LlamadaBuscarFormasDePago OrElse iTipo = LlamadaBuscarClienteSDO OrElse iTipo = LlamadaBuscarElementoHostelero1 OrElse iTipo = LlamadaBuscarElementoHostelero2 Then
+                Return Numero
+            End If
+            If iTipo = LlamadaBuscarVentas OrElse iTipo = LlamadaBuscarSeriesTpv OrElse iTipo = LlamadaBuscarSeriesTpvTipoDoc6 OrElse iTipo = LlamadaBuscarBoton Then
+                Return Texto
+            End If
+            Return iTipo
+        End Function
 
         ''' <summary>
         ''' Asks the user for one report parameter and writes the choice to oDefinicionParam.Valor.

@@ -278,7 +278,7 @@ Partial Public Class PaymentMethodListing
             oImp.EscribirTexto(CStr(Parametro("DescTermFin")))
         End If
 
-        If aaya Then
+        If MostrarHoraImpresion Then
             oImp.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString())
         End If
         If HayQueNumerar Then

@@ -13,4 +13,14 @@ Public Class PrintSettings
         Impresora = CType(tabla.Rows(0), CapaDatos.DsImpresoras.ImpresorasRow)
         Return True
     End Function
+
+    ''' <summary>
+    ''' The Impresoras row of a printer, or Nothing when the code is not there (a print object made
+    ''' from Nothing prints nothing).
+    ''' </summary>
+    Public Shared Function DatosImpresora(ByVal Codigo As Decimal) As CapaDatos.DsImpresoras.ImpresorasRow
+        Dim Ajustes As New PrintSettings
+        If Not Ajustes.Leer(Codigo) Then Return Nothing
+        Return Ajustes.Impresora
+    End Function
 End Class

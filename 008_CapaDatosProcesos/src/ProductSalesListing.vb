@@ -232,7 +232,7 @@ Partial Public Class SalesReports3
                 ImpresionGeneral.EscribirTexto(Parametro("DescTermFin"))
             End If
 
-            If _ImprimirHora Then
+            If MostrarHoraImpresion Then
                 ImpresionGeneral.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 
@@ -247,7 +247,7 @@ Partial Public Class SalesReports3
             ' = 48, narrower than the rule line.
             RaLin = VarTrabajo.Ancho - 27
 
-            If _Mostrar_Ingredientes = 1 Then
+            If CodigoODescripcion = 1 Then
                 Cadena = Traduc(3428).ToUpper
             Else
                 Cadena = Traduc(5985).ToUpper
@@ -281,11 +281,11 @@ Partial Public Class SalesReports3
                     ImpresionGeneral.EscribirTexto(VarTrabajo.Ralla)
                 End If
                 VarProducto_Servicio = DrGeneral.NumericoInt1
-                If _Mostrar_Ingredientes = 1 Then
+                If CodigoODescripcion = 1 Then
                     ' Mode 1 prints the PLU as a whole number and mode 2 prints the description.
                     Cadena = sDecimal(DrGeneral.Numerico1, zFormatStr.TipoDecimales.Cero, 0, True, False, RaLin, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                If _Mostrar_Ingredientes = 2 Then
+                If CodigoODescripcion = 2 Then
                     Cadena = sString(DrGeneral.Cadena1, RaLin, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 Cadena2 = sDecimal(DrGeneral.Numerico2, zFormatStr.TipoDecimales._3, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)

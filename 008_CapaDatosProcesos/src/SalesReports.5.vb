@@ -217,7 +217,7 @@ Partial Public Class SalesReports
                     For i = 0 To 99
                         If TotalesIvasT1(i) <> 0 Then
                             ContLineasIVAS = ContLineasIVAS + 1
-                            DtIvas.axgc(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
+                            DtIvas.axgc(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, NombreImpuesto, "", "", TerminalAnt)
                         End If
                     Next
                     For i = 0 To 99
@@ -350,7 +350,7 @@ Partial Public Class SalesReports
                 For i = 0 To 99
                     If TotalesIvasT1(i) <> 0 Then
                         ContLineasIVAS = ContLineasIVAS + 1
-                        DtIvas.axgc(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
+                        DtIvas.axgc(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, NombreImpuesto, "", "", TerminalAnt)
                     End If
                 Next
                 For i = 0 To 99

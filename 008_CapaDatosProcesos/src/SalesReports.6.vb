@@ -61,7 +61,7 @@ Partial Public Class SalesReports
                             zSQL.FechaMinima, IVA(U), _
                             TotalBase(U), TotalImporteIVA(U), _
                             LineasGrabadas, CInt(TotalArqueo), _
-                            0, Vgcomun, "", "", Terminal)
+                            0, NombreImpuesto, "", "", Terminal)
                         End If
                     Next
                     ' The rate slots are cleared so the next group starts with no rates.
@@ -182,7 +182,7 @@ Partial Public Class SalesReports
                 For U = 0 To 99
                     If TotalBase(U) <> 0 Then
                         VIva = VIva + 1
-                        DtIVADinamico.AxGc(VIva, zSQL.FechaMinima, IVA(U), TotalBase(U), TotalImporteIVA(U), LineasGrabadas, CInt(TotalArqueo), 0, Vgcomun, "", "", Terminal)
+                        DtIVADinamico.AxGc(VIva, zSQL.FechaMinima, IVA(U), TotalBase(U), TotalImporteIVA(U), LineasGrabadas, CInt(TotalArqueo), 0, NombreImpuesto, "", "", Terminal)
                     End If
                 Next
                 For U = 0 To 99

@@ -80,7 +80,7 @@ Partial Public Class SalesReports3
                 obje.EscribirTexto(Traduc(13614) & CStr(Parametro("TerminalFinal")))
                 obje.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
-            If aaya Then
+            If MostrarHoraImpresion Then
                 obje.EscribirTexto("HORA : " & DateTime.Now.ToLongTimeString)
             End If
 

@@ -76,7 +76,7 @@ Partial Public Class SalesReports3
             End If
 
 
-            If aaya Then
+            If MostrarHoraImpresion Then
                 im.EscribirTexto(Traduc(5896) & Now.ToLongTimeString)
             End If
 

@@ -129,7 +129,7 @@ Partial Public Class SalesReports3
                 'buscamos su descripcion 
                 DescripcionTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Arr_Terminal(Terminal))
                 Impresion.EscribirTexto(DescripcionTerminal)
-                If MostrarHoraListado Then Impresion.EscribirTexto(String.Concat(Traduc(5896), Date.Now.ToLongTimeString))
+                If MostrarHoraImpresion Then Impresion.EscribirTexto(String.Concat(Traduc(5896), Date.Now.ToLongTimeString))
                 If HayQueNumerarTerminales = True Then
                     NumCorTerminal = TerminalMaintenanceValidator.NumeroCorrelativoTerminal(CDec(Parametro("TerminalInicial")))
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))

@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
                 zImp.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
             '
-            If HoraSN Then
+            If MostrarHoraImpresion Then
                 zImp.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
             End If
             '

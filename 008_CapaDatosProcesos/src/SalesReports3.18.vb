@@ -106,7 +106,7 @@ Partial Public Class SalesReports3
                 Call TerminalMaintenanceValidator.gEsFechaUltimo(Terminales(Ind_Todos))
                 ' This check is tested right after gEsFechaUltimo for the same terminal, so keep
                 ' the two together and in this order.
-                If EsUltimaFech Then
+                If MostrarHoraImpresion Then
                     Call aImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If
                 If HayQueNumerar Then
@@ -118,7 +118,7 @@ Partial Public Class SalesReports3
 
                 Call aImpresion.EscribirTexto(aIVar.Ralla)
 
-                Call aImpresion.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %     " & gsTLU & "    " & Traduc(3777))
+                Call aImpresion.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %     " & NombreImpuesto & "    " & Traduc(3777))
 
                 Call aImpresion.EscribirTexto(aIVar.Ralla)
                 Dim hayepigrafeya As Boolean = False
@@ -306,9 +306,9 @@ Partial Public Class SalesReports3
                 Call aImpresion.EscribirTexto(Traduc(3777) & "   " & ValorCampo & "     " & ValorCampo2 & " " & ValorCampo3)
                 Call aImpresion.EscribirTexto(aIVar.Ralla)
 
-                Call aImpresion.EscribirTexto(sString(Traduc(6118) & gsTLU, aIVar.Ancho, TipoAlineado.Centro))
+                Call aImpresion.EscribirTexto(sString(Traduc(6118) & NombreImpuesto, aIVar.Ancho, TipoAlineado.Centro))
                 Call aImpresion.EscribirTexto(" ")
-                Call aImpresion.EscribirTexto("% " & gsLiteralIva & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & gsTLU & "     TOTAL")
+                Call aImpresion.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     TOTAL")
 
                 ' Per-terminal summary by rate, ordered by Numerico1. The total column is
                 ' Numerico2 + Numerico3.
@@ -334,9 +334,9 @@ Partial Public Class SalesReports3
 
                 Call aImpresion.EscribirTexto(sString("TOTAL GENERAL", aIVar.Ancho, TipoAlineado.Centro))
 
-                Call aImpresion.EscribirTexto(sString(Traduc(6118) & gsTLU, aIVar.Ancho, TipoAlineado.Centro))
+                Call aImpresion.EscribirTexto(sString(Traduc(6118) & NombreImpuesto, aIVar.Ancho, TipoAlineado.Centro))
                 Call aImpresion.EscribirTexto(" ")
-                Call aImpresion.EscribirTexto("% " & gsLiteralIva & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & gsTLU & "     TOTAL")
+                Call aImpresion.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     TOTAL")
 
                 ' These rows are not filtered by terminal, so they cover every terminal on the
                 ' listing.

@@ -102,7 +102,7 @@ Partial Public Class SalesReports3
                 InterL = TerminalMaintenanceValidator.akeb(Terminales(Idx))
                 xImpresoraGeneral.EscribirTexto(InterL)
 
-                If aaya Then
+                If MostrarHoraImpresion Then
                     xImpresoraGeneral.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If
 
@@ -115,7 +115,7 @@ Partial Public Class SalesReports3
                 End If
 
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
-                xImpresoraGeneral.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %     " & aayk & "    " & Traduc(3777))
+                xImpresoraGeneral.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %     " & NombreImpuesto & "    " & Traduc(3777))
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
                 Dim v As Boolean = False
 
@@ -317,9 +317,9 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(Traduc(3777) & "     " & Cad3 & " " & Cad4 & " " & Cad5)
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
 
-                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & aayk, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
+                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & NombreImpuesto, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 xImpresoraGeneral.EscribirTexto(" ")
-                xImpresoraGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068).ToUpper() & "      " & Traduc(6122) & " " & aayk)
+                xImpresoraGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068).ToUpper() & "      " & Traduc(6122) & " " & NombreImpuesto)
 
                 ' Per-rate summary for this terminal, ordered by Numerico1, the value shown in the
                 ' % column.
@@ -340,9 +340,9 @@ Partial Public Class SalesReports3
             ' column is Numerico2 plus Numerico3.
             If Items > 0 Then
                 xImpresoraGeneral.EscribirTexto(sString("TOTAL GENERAL", xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
-                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & aayk, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
+                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & NombreImpuesto, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 xImpresoraGeneral.EscribirTexto(" ")
-                xImpresoraGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     TOTAL")
+                xImpresoraGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     TOTAL")
                 For Each rTotal As DsInformes.IvaRow In azdm.Select
                     Cad3 = sDecimal(rTotal.Numerico1, zFormatStr.TipoDecimales.Comas5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cad4 = sDecimal(rTotal.Numerico2, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)

@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
                 oPDE.EscribirTexto(sFiltroVentas)
             End If
 
-            If bAyaTablaInformes Then oPDE.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then oPDE.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             ' hay que imprimir los rangos de albaranes
             If bNumerado Then
@@ -98,7 +98,7 @@ Partial Public Class SalesReports3
             Dim n As Integer = VT.Ancho - 18
 
             Dim sDesPlu As String
-            If vTipImpresion = (3) Then
+            If CodigoODescripcion = (3) Then
                 sDesPlu = Traduc(3428)
             Else
                 sDesPlu = Traduc(5985)
@@ -164,10 +164,10 @@ Partial Public Class SalesReports3
 
                 ' vTipImpresion 3 prints the numeric code Numerico3 and 2 prints the text Cadena1,
                 ' matching the heading chosen above.
-                If vTipImpresion = (3) Then
+                If CodigoODescripcion = (3) Then
                     sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico3), zFormatStr.TipoDecimales.Numerico, 0, True, False, n, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                If vTipImpresion = 2 Then
+                If CodigoODescripcion = 2 Then
                     sCadena = CapaUtil.zFormatStr.sString(CStr(oDr.Cadena1), n, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 'visualizamos acumuladores

@@ -68,7 +68,7 @@ Partial Public Class SalesReports3
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(13614) & CStr(Parametro("TerminalFinal")))
                 Impresora.EscribirTexto(Parametro("DescTermFin"))
             End If
-            If HoraImpresion Then Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
             If NumerarTickets Then
                 ' The listing number is taken for the initial terminal only, even when a range is
                 ' printed.

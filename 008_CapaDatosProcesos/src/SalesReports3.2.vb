@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
             End If
 
             ' This is the time of printing, not the time of the closing.
-            If MostrarHora Then ET.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then ET.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
             If HayQueNumerar Then
                 ' The listing number is looked up for the initial terminal only. The parameter
                 ' must convert to Decimal.
@@ -98,7 +98,7 @@ Partial Public Class SalesReports3
             ' exactly. At 56 columns that is 29 + 27.
             Dim Anchod As Integer = Datos.Ancho - 27
             Dim Cabecera1 As String
-            If TipoListado = 1 Then
+            If CodigoODescripcion = 1 Then
                 Cabecera1 = Traduc(3428).ToUpper
             Else
                 Cabecera1 = Traduc(5985).ToUpper
@@ -122,10 +122,10 @@ Partial Public Class SalesReports3
             For Each dr In ReportSummaryTable.Select("", "Numerico3")
                 ' Type 1 uses Numerico3 with no decimals as the label. Type 2 uses the text in
                 ' Cadena1.
-                If TipoListado = 1 Then
+                If CodigoODescripcion = 1 Then
                     D1 = zFormatStr.sDecimal(dr.Numerico3, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, Anchod, zFormatStr.TipoAlineado.DerechaSinEspacios)
                 End If
-                If TipoListado = 2 Then
+                If CodigoODescripcion = 2 Then
                     D1 = zFormatStr.sString(dr.Cadena1, Anchod, zFormatStr.TipoAlineado.DerechaSinEspacios)
                 End If
                 D2 = zFormatStr.sDecimal(dr.Numerico1, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 8, zFormatStr.TipoAlineado.Izquierda)
@@ -158,7 +158,7 @@ Partial Public Class SalesReports3
             ET.EscribirTexto(D1)
             ' The accounting date is appended to the caption before centering. A long date can
             ' push the line past the page width.
-            D1 = zFormatStr.sString(Traduc(5989) & FechaContable, Datos.Ancho, zFormatStr.TipoAlineado.Centro)
+            D1 = zFormatStr.sString(Traduc(5989) & NombreImpuesto, Datos.Ancho, zFormatStr.TipoAlineado.Centro)
             ET.EscribirTexto(D1)
             ET.EscribirTexto(" ")
             D1 = zFormatStr.sString(Traduc(5900), Datos.Ancho, zFormatStr.TipoAlineado.Centro)
@@ -240,7 +240,7 @@ Partial Public Class SalesReports3
                 ET.EscribirTexto(Filtrado)
             End If
 
-            If MostrarHora Then ET.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then ET.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             If HayQueNumerar Then
                 Numero = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
@@ -252,7 +252,7 @@ Partial Public Class SalesReports3
             ' Row width is Anchod + 1 + 10 + 1 + 11 = Ancho. At 56 columns that is 33 + 23.
             Dim Anchod As Integer = Datos.Ancho - 23
             Dim Cabecera1 As String
-            If TipoListado = 1 Then
+            If CodigoODescripcion = 1 Then
                 Cabecera1 = Traduc(3428)
             Else
                 Cabecera1 = Traduc(5985)
@@ -273,10 +273,10 @@ Partial Public Class SalesReports3
                 ' The label is reset on every row, so a TipoListado other than 1 or 2 prints a
                 ' blank label rather than the previous row's label.
                 D1 = ""
-                If TipoListado = 1 Then
+                If CodigoODescripcion = 1 Then
                     D1 = zFormatStr.sDecimal(dr.Numerico3, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, Anchod, zFormatStr.TipoAlineado.DerechaSinEspacios)
                 End If
-                If TipoListado = 2 Then
+                If CodigoODescripcion = 2 Then
                     D1 = zFormatStr.sString(dr.Cadena1, Anchod, zFormatStr.TipoAlineado.DerechaSinEspacios)
                 End If
                 D2 = zFormatStr.sDecimal(dr.Numerico1, zFormatStr.TipoDecimales.TresDecimales, 3, True, False, 10, zFormatStr.TipoAlineado.Izquierda)
@@ -304,7 +304,7 @@ Partial Public Class SalesReports3
             ET.EscribirTexto(D1)
             ' The accounting date is appended before centering, so the caption and date are
             ' centered together.
-            D1 = zFormatStr.sString(Traduc(5989) & FechaContable, Datos.Ancho, zFormatStr.TipoAlineado.Centro)
+            D1 = zFormatStr.sString(Traduc(5989) & NombreImpuesto, Datos.Ancho, zFormatStr.TipoAlineado.Centro)
             ET.EscribirTexto(D1)
 
             ET.EscribirTexto(" ")

@@ -513,7 +513,7 @@ Partial Public Class SalesReports3
 			impresion.EscribirTexto(Traducs.Traducs.Traduc(5891) & Parametro("Turno").ToString)
 			impresion.EscribirTexto(Traducs.Traducs.Traduc(4270) & CStr(Parametro("TerminalInicial")))
 			impresion.EscribirTexto(CStr(Parametro("DescTermIni")))
-			If aaya Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
+			If MostrarHoraImpresion Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 			' The main device number is looked up and printed only when numbering is requested.
 			If numerar Then
 				nDispositivoPPal = TerminalMaintenanceValidator.akdq(CDec(Parametro("TerminalInicial")))
@@ -523,7 +523,7 @@ Partial Public Class SalesReports3
 
 			impresion.EscribirTexto(vt.Ralla)
 			impresion.EscribirTexto(Traducs.Traducs.Traduc(3369).ToUpper & "      " & Traducs.Traducs.Traduc(6543))
-			col4 = Traducs.Traducs.Traduc(4068) & "           %       " & aayk & "      " & Traducs.Traducs.Traduc(3777) & " N.D."
+			col4 = Traducs.Traducs.Traduc(4068) & "           %       " & NombreImpuesto & "      " & Traducs.Traducs.Traduc(3777) & " N.D."
 			impresion.EscribirTexto(col4)
 			impresion.EscribirTexto(vt.Ralla)
 
@@ -554,9 +554,9 @@ Partial Public Class SalesReports3
 			col3 = zFormatStr.sDecimal(total, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 			impresion.EscribirTexto(col1 & "       " & col2 & " " & col3)
 			impresion.EscribirTexto(vt.Ralla)
-			impresion.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & aayk, vt.Ancho, zFormatStr.TipoAlineado.Centro))
+			impresion.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, vt.Ancho, zFormatStr.TipoAlineado.Centro))
 			impresion.EscribirTexto(" ")
-			impresion.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & aayk)
+			impresion.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
 			' Summary lines come from azdu: rate, base and VAT per rate for the whole period.
 			For Each lin2 As CapaDatosProcesos.DsInformes.IvaRow In azdu
 				col1 = zFormatStr.sDecimal(lin2.Numerico1, zFormatStr.TipoDecimales.Porcentajes, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)

@@ -190,7 +190,7 @@ Partial Public Class SalesReports3
             End If
 
 
-            If imprimirHora Then
+            If MostrarHoraImpresion Then
                 Imp.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
             End If
 

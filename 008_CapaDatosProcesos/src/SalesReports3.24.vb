@@ -102,7 +102,7 @@ Partial Public Class SalesReports3
                 Report.EscribirTexto(Filtrado)
 
             End If
-            If bImprimirFecha Then
+            If MostrarHoraImpresion Then
                 ' Only the time of printing is shown, not the date.
                 Report.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
             End If

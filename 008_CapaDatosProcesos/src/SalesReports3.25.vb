@@ -70,7 +70,7 @@ Partial Public Class SalesReports3
                 Documento.EscribirTexto(Traduc(13614) & CStr(Parametro("TerminalFinal")))
                 Documento.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
-            If ControlHora Then
+            If MostrarHoraImpresion Then
                 Documento.EscribirTexto(Traduc(5896) & System.DateTime.Now.ToLongTimeString)
             End If
 
@@ -87,7 +87,7 @@ Partial Public Class SalesReports3
             Dim LongAux As Integer = VarTrabajo.Ancho - 23
             Dim TextoAux As String
 
-            If CodigoPresentacion = 1 Then
+            If CodigoODescripcion = 1 Then
                 TextoAux = Traduc(3428)
             Else
                 TextoAux = Traduc(5985)
@@ -110,12 +110,12 @@ Partial Public Class SalesReports3
             ' Rows print by descending quantity, Numerico1. Both totals add up every printed row.
             For Each Linea In TablaDeparPlus.Select("", "Numerico1 DESC")
 
-                If CodigoPresentacion = 1 Then
+                If CodigoODescripcion = 1 Then
                     ' Presentation 1 prints the numeric code, Numerico3, in the description
                     ' column, and presentation 2 prints the text, Cadena1.
                     Texto1 = sDecimal(Linea.Numerico3, 0, 0, True, False, LongAux, 0)
                 End If
-                If CodigoPresentacion = 2 Then
+                If CodigoODescripcion = 2 Then
                     Texto1 = sString(Linea.Cadena1, LongAux, 0)
                 End If
 
@@ -146,7 +146,7 @@ Partial Public Class SalesReports3
 
             Texto1 = sString(Traduc(5988), VarTrabajo.Ancho, 2)
             Documento.EscribirTexto(Texto1)
-            Texto1 = sString(Traduc(5989) & vcK_Caja, VarTrabajo.Ancho, 2)
+            Texto1 = sString(Traduc(5989) & NombreImpuesto, VarTrabajo.Ancho, 2)
             Documento.EscribirTexto(Texto1)
 
             Documento.EscribirTexto(" ")
@@ -226,7 +226,7 @@ Partial Public Class SalesReports3
                 Documento.EscribirTexto(Traduc(13614) & CStr(Parametro("TerminalFinal")))
                 Documento.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
-            If ControlHora Then
+            If MostrarHoraImpresion Then
                 Documento.EscribirTexto(Traduc(5896) & System.DateTime.Now.ToLongTimeString)
             End If
 

@@ -87,7 +87,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(Parametro("DescTermFin"))
             End If
 
-            If aaya Then
+            If MostrarHoraImpresion Then
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
             End If
 

@@ -77,7 +77,7 @@ Partial Public Class SalesReports3
             End If
 
             ' The print time is written only when actually printing.
-            If sEsImprimir Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             If blnNumerar Then
                 Operaciones = TerminalMaintenanceValidator.obten_TerminalPru(CDec(Parametro("TerminalInicial")))
@@ -332,7 +332,7 @@ Partial Public Class SalesReports3
                 ListadoImpresion.EscribirTexto(strMensaje)
             End If
 
-            If sEsImprimir Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             If blnNumerar Then
                 Operaciones = TerminalMaintenanceValidator.obten_TerminalPru(CDec(Parametro("TerminalInicial")))

@@ -111,7 +111,7 @@ Partial Public Class SalesReports3
 
                 impresion.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString)
 
-                If aaya = True Then impresion.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
+                If MostrarHoraImpresion = True Then impresion.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
                 'Si marca la opcion de numerar deberemos de hallar aquí cual es el numero de inicio del primer tiket
                 If HayQueNumerar Then
@@ -139,11 +139,11 @@ Partial Public Class SalesReports3
                             If NIT > 0 And NIT <> Dr.NumericoInt1 Then
                                 impresion.EscribirTexto(vars.Ralla)
 
-                                sTxt = sString(Traduc(6118) & aayk, 40, TipoAlineado.Centro)
+                                sTxt = sString(Traduc(6118) & NombreImpuesto, 40, TipoAlineado.Centro)
                                 impresion.EscribirTexto(sTxt)
                                 impresion.EscribirTexto(" ")
 
-                                sTxt2 = sString("    % " & aayl & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & aayk, 40, TipoAlineado.Centro)
+                                sTxt2 = sString("    % " & AbreviaturaImpuesto & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & NombreImpuesto, 40, TipoAlineado.Centro)
                                 impresion.EscribirTexto(sTxt2)
 
                                 ' The filter uses NIT, the finished series, not the series of the
@@ -215,10 +215,10 @@ Partial Public Class SalesReports3
 
                     impresion.EscribirTexto(vars.Ralla)
 
-                    sTxt = sString(Traduc(6118) & aayk, 40, TipoAlineado.Centro)
+                    sTxt = sString(Traduc(6118) & NombreImpuesto, 40, TipoAlineado.Centro)
                     impresion.EscribirTexto(sTxt)
                     impresion.EscribirTexto(" ")
-                    sTxt2 = sString("    % " & aayl & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & aayk, 40, TipoAlineado.Centro)
+                    sTxt2 = sString("    % " & AbreviaturaImpuesto & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & NombreImpuesto, 40, TipoAlineado.Centro)
                     impresion.EscribirTexto(sTxt2)
 
                     For Each DrDesg As DsInformes.IvaRow In azfd.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)

@@ -83,7 +83,7 @@ Partial Public Class SalesReports3
                 Impresora.EscribirTexto(Parametro("DescTermFin"))
             End If
 
-            If pImprimirLaHora Then
+            If MostrarHoraImpresion Then
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 

@@ -74,7 +74,7 @@ Partial Public Class SalesReports3
                 printer.EscribirTexto(Traducs.Traducs.Traduc(13614) & CStr(Parametro("TerminalFinal")))
                 printer.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
-            If aaya Then
+            If MostrarHoraImpresion Then
                 printer.EscribirTexto(Traducs.Traducs.Traduc(5896) & System.DateTime.Now.ToLongTimeString())
             End If
             If mustNumber Then
@@ -112,7 +112,7 @@ Partial Public Class SalesReports3
                 ' The label and name fill descWidth+8 characters, and eight spaces follow, so
                 ' Numerico5 starts at column descWidth+16. That is where the amount column starts
                 ' on the line above (6+1+descWidth+1+7+1).
-                text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6107) & aayk & " - " & row.Cadena1, descWidth + 8, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6107) & NombreImpuesto & " - " & row.Cadena1, descWidth + 8, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 text2 = CapaUtil.zFormatStr.sDecimal(row.Numerico5, CapaUtil.zFormatStr.TipoDecimales.Euros, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 printer.EscribirTexto(text1 & "        " & text2)
 
@@ -134,7 +134,7 @@ Partial Public Class SalesReports3
             text2 = CapaUtil.zFormatStr.sDecimal(totalAmount, CapaUtil.zFormatStr.TipoDecimales.Euros, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             printer.EscribirTexto(text1 & text2)
 
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6110) & aayk & ": ", 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6110) & NombreImpuesto & ": ", 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             text2 = CapaUtil.zFormatStr.sDecimal(totalInvitation, CapaUtil.zFormatStr.TipoDecimales.Euros, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             printer.EscribirTexto(text1 & text2)
 
@@ -146,7 +146,7 @@ Partial Public Class SalesReports3
             printer.EscribirTexto(text1)
             text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5988), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             printer.EscribirTexto(text1)
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & aayk, work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             printer.EscribirTexto(text1)
 
             printer.EscribirTexto(" ")
@@ -253,7 +253,7 @@ Partial Public Class SalesReports3
 
                     For index = 0 To 99
                         If vatBases(index) <> Decimal.Zero Then
-                            azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, aayk, " ", " ", lastTerminal)
+                            azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -395,7 +395,7 @@ Partial Public Class SalesReports3
             ' terminal 0 can be summarised.
             For index = 0 To 99
                 If vatBases(index) <> Decimal.Zero Then
-                    azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, aayk, " ", " ", lastTerminal)
+                    azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
                 End If
             Next
 

@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
             Dim mStrResultado2 As String = TerminalMaintenanceValidator.GetTerminalDescription(CDec(Parametro("TerminalFinal")))
             pImpreso.EscribirTexto(mStrResultado2)
 
-            If PrintTime Then
+            If MostrarHoraImpresion Then
                 pImpreso.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString())
             End If
 

@@ -466,7 +466,7 @@ Partial Public Class SalesReports3
                 kzPrinter.EscribirTexto(cadFiltro)
             End If
 
-            If KgcHora Then
+            If MostrarHoraImpresion Then
                 kzPrinter.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
             If hayQueNumerar Then
@@ -556,7 +556,7 @@ Partial Public Class SalesReports3
             kzPrinter.EscribirTexto(cad)
             cad = zFormatStr.sString(Traducs.Traducs.Traduc(5988), Var.Ancho, zFormatStr.TipoAlineado.Centro)
             kzPrinter.EscribirTexto(cad)
-            cad = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & KgcTitulo2, Var.Ancho, zFormatStr.TipoAlineado.Centro)
+            cad = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, Var.Ancho, zFormatStr.TipoAlineado.Centro)
             kzPrinter.EscribirTexto(cad)
 
             Numerar = False

@@ -84,7 +84,7 @@ Partial Public Class SalesReports3
                 Impresion.EscribirTexto(Traduc(13614) & CStr(Parametro("TerminalFinal")))
                 Impresion.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
-            If aaya = True Then Impresion.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
+            If MostrarHoraImpresion = True Then Impresion.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
             If HayQueNumerar = True Then
                 ' The note count is taken for the initial terminal only, even when a range is

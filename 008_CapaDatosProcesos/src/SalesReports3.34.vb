@@ -93,7 +93,7 @@ Partial Public Class SalesReports3
 
       End If
 
-      If MostrarHora Then
+      If MostrarHoraImpresion Then
         impresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
       End If
 

@@ -87,7 +87,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            If aaya Then
+            If MostrarHoraImpresion Then
                 impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString())
             End If
 
@@ -103,7 +103,7 @@ Partial Public Class SalesReports3
             ' Each of the three numeric columns takes a space plus 8 characters, 27 in all, and
             ' the description column gets the rest. At the minimum width of 56 that leaves 29.
             longdescripcion = vt.Ancho - 27
-            If aayd = 1 Then
+            If CodigoODescripcion = 1 Then
                 lineadescip = Traducs.Traducs.Traduc(3428)
             Else
                 lineadescip = Traducs.Traducs.Traduc(5985)
@@ -164,10 +164,10 @@ Partial Public Class SalesReports3
                 End If
 
                 ' 1 prints the item code, 2 the description text.
-                If aayd = 1 Then
+                If CodigoODescripcion = 1 Then
                     linea = zFormatStr.sDecimal(rowD.Numerico3, 0, 0, True, False, longdescripcion, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                If aayd = 2 Then
+                If CodigoODescripcion = 2 Then
                     linea = zFormatStr.sString(rowD.Cadena1, longdescripcion, zFormatStr.TipoAlineado.Izquierda)
                 End If
 
@@ -218,7 +218,7 @@ Partial Public Class SalesReports3
             impresion.EscribirTexto(linea)
             linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5988), vt.Ancho, 2)
             impresion.EscribirTexto(linea)
-            linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & CStr(aayk), vt.Ancho, 2)
+            linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & CStr(NombreImpuesto), vt.Ancho, 2)
             impresion.EscribirTexto(linea)
             impresion.EscribirTexto(" ")
             linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5900), vt.Ancho, 2)

@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            If pHora Then
+            If MostrarHoraImpresion Then
                 iRep.EscribirTexto(Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 

@@ -107,7 +107,7 @@ Public Class SalesReports3
             au = Trabajo.Ancho - 23
 
             Dim d As String
-            If _tipodescbase = 1 Then
+            If CodigoODescripcion = 1 Then
                 d = Traduc(3428)
             Else
                 d = Traduc(5985)
@@ -133,10 +133,10 @@ Public Class SalesReports3
             ' prints Cadena1, both au wide.
             For Each seg In azgn.Select("", "Numerico3")
 
-                If _tipodescbase = 1 Then
+                If CodigoODescripcion = 1 Then
                     Linea = sDecimal(seg.Numerico3, 0, 0, True, False, au, TipoAlineado.Izquierda)
                 End If
-                If _tipodescbase = 2 Then
+                If CodigoODescripcion = 2 Then
                     Linea = sString(seg.Cadena1, au, TipoAlineado.Izquierda)
                 End If
 
@@ -173,7 +173,7 @@ Public Class SalesReports3
             Linea = sString(Traduc(5988), Trabajo.Ancho, TipoAlineado.Centro)
             ImpGral.EscribirTexto(Linea)
 
-            Linea = sString(Traduc(5989) & _titulototeminuto, Trabajo.Ancho, TipoAlineado.Centro)
+            Linea = sString(Traduc(5989) & NombreImpuesto, Trabajo.Ancho, TipoAlineado.Centro)
             ImpGral.EscribirTexto(Linea)
             ImpGral.EscribirTexto(" ")
 

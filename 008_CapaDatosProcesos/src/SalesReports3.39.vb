@@ -93,7 +93,7 @@ Partial Class SalesReports3
                 I.EscribirTexto(St)
             End If
 
-            If HayQueHora Then
+            If MostrarHoraImpresion Then
                 I.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 

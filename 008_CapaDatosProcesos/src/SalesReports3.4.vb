@@ -109,7 +109,7 @@ Partial Public Class SalesReports3
                 Img.EscribirTexto(Traduc(4270) & Array_Terminal(iterminal))
                 Nombre_Terminal = TerminalMaintenanceValidator.NombreTerminal(Array_Terminal(iterminal))
                 Img.EscribirTexto(Nombre_Terminal)
-                If pbImprimirHora Then
+                If MostrarHoraImpresion Then
                     Img.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If
 
@@ -123,7 +123,7 @@ Partial Public Class SalesReports3
                 '==========================================================================================
 
                 Img.EscribirTexto(Vt.Ralla)
-                Img.EscribirTexto(Traduc(5032) & "                " & Traduc(4068) & "   " & pbTipo & "     " & Traduc(3777) & " R " & Traduc(4189))
+                Img.EscribirTexto(Traduc(5032) & "                " & Traduc(4068) & "   " & NombreImpuesto & "     " & Traduc(3777) & " R " & Traduc(4189))
                 Img.EscribirTexto(Vt.Ralla)
                 ' Las Cabe1 ya nos vienen ordenadas por terminal, fecha y numero
                 For Each Dt In Me.TablaDocumentos
@@ -171,10 +171,10 @@ Partial Public Class SalesReports3
                 Img.EscribirTexto(Vt.Ralla)
 
                 ' CABECERA IVA
-                Nombre_Terminal = zFormatStr.sString(Traduc(6121) & pbTipo, Vt.Ancho, zFormatStr.TipoAlineado.Centro)
+                Nombre_Terminal = zFormatStr.sString(Traduc(6121) & NombreImpuesto, Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Img.EscribirTexto(Nombre_Terminal)
                 Img.EscribirTexto(" ")
-                Nombre_Terminal = "% " & pbTipoIva & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & pbTipo
+                Nombre_Terminal = "% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto
                 Img.EscribirTexto(Nombre_Terminal)
 
                 For Each DtIva In Me.TablaIva
@@ -353,7 +353,7 @@ Partial Public Class SalesReports3
                     ' The slot index becomes the row key, and empty slots are skipped.
                     For ibase = 0 To 99
                         If GrupoBaseFp(ibase) <> 0 Then
-                            Me.TablaResumenIva.AddResumenIvaRow(ibase, zSQL.FechaMinima(), GrupoIvaFp(ibase), GrupoBaseFp(ibase), GrupoImporteIvaFp(ibase), 0, 0, 0, pbTipo, " ", " ", iTerminal)
+                            Me.TablaResumenIva.AddResumenIvaRow(ibase, zSQL.FechaMinima(), GrupoIvaFp(ibase), GrupoBaseFp(ibase), GrupoImporteIvaFp(ibase), 0, 0, 0, NombreImpuesto, " ", " ", iTerminal)
                         End If
                     Next
 
@@ -536,7 +536,7 @@ Partial Public Class SalesReports3
             ' iTerminal stays 0 and every slot is empty, so no tax rows are added.
             For IBase = 0 To 99
                 If GrupoBaseFp(IBase) <> 0 Then
-                    Me.TablaResumenIva.AddResumenIvaRow(IBase, zSQL.FechaMinima(), GrupoIvaFp(IBase), GrupoBaseFp(IBase), GrupoImporteIvaFp(IBase), 0, 0, 0, pbTipo, " ", " ", iTerminal)
+                    Me.TablaResumenIva.AddResumenIvaRow(IBase, zSQL.FechaMinima(), GrupoIvaFp(IBase), GrupoBaseFp(IBase), GrupoImporteIvaFp(IBase), 0, 0, 0, NombreImpuesto, " ", " ", iTerminal)
                 End If
             Next
 

@@ -81,7 +81,7 @@ Partial Public Class SalesReports3
             End If
 
 
-            If aaya Then impresora.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString())
+            If MostrarHoraImpresion Then impresora.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString())
 
 
             ' The starting ticket number is printed only when numbering is enabled.

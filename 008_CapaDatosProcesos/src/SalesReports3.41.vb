@@ -99,7 +99,7 @@ Partial Public Class SalesReports3
             End If
 
             ' Hora de impresión según solicitud del usuario:
-            If pImprimirLaHora Then
+            If MostrarHoraImpresion Then
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 

@@ -83,7 +83,7 @@ Partial Public Class SalesReports3
             End If
 
 
-            If Pasar_desglose_timbres_en_listado Then Ipg.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then Ipg.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 
             If Numerar Then
                 ' The number printed comes from the initial terminal only.
@@ -102,7 +102,7 @@ Partial Public Class SalesReports3
             ' the description. Taking 24 from Ancho fills the page: with Ancho 56 the description
             ' gets 32 characters and the line is 56.
             mAncho_Descrip = Vt.Ancho - 24
-            If Listado_incluidos_en_ticket = 1 Then
+            If CodigoODescripcion = 1 Then
                 Desc1 = Traducs.Traducs.Traduc(3428).ToUpper
             Else
                 Desc1 = Traducs.Traducs.Traduc(5985).ToUpper
@@ -157,10 +157,10 @@ Partial Public Class SalesReports3
                     CR_Ant = 0
                 End If
 
-                If Listado_incluidos_en_ticket = 1 Then
+                If CodigoODescripcion = 1 Then
                     Cadena = zFormatStr.sDecimal(Linea.Numerico1, zFormatStr.TipoDecimales.cSinDecimales, 0, True, False, mAncho_Descrip, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                If Listado_incluidos_en_ticket = 2 Then
+                If CodigoODescripcion = 2 Then
                     Cadena = zFormatStr.sString(Linea.Cadena1, mAncho_Descrip, zFormatStr.TipoAlineado.Izquierda)
                 End If
 

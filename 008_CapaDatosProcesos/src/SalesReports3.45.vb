@@ -162,7 +162,7 @@ Public Class SalesReports3
                         For zNum = 0 To 99
                             If zBase(zNum) <> 0 Then
                                 xRegistroIva = xRegistroIva + 1
-                                azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, aayk, "", "", 0)
+                                azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
                             End If
                         Next zNum
                         ' Clearing every slot keeps rates and amounts from carrying into the next
@@ -290,7 +290,7 @@ Public Class SalesReports3
                 For zNum = 0 To 99
                     If zBase(zNum) <> 0 Then
                         xRegistroIva = xRegistroIva + 1
-                        azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, aayk, "", "", 0)
+                        azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
                     End If
                 Next zNum
                 For xRegIva = 0 To 99

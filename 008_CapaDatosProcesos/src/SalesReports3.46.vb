@@ -73,7 +73,7 @@ Public Class SalesReports3
             cli_imp.EscribirTexto(Traduc(5890) & "   : " & CDate(Parametro("FechaFinal")))
             cli_imp.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString())
 
-            If ImprimirHora Then
+            If MostrarHoraImpresion Then
                 cli_imp.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString())
             End If
 
@@ -130,10 +130,10 @@ Public Class SalesReports3
                 cli_imp.EscribirTexto(vartra.Ralla)
                 ' This title is centred on a fixed width of 40, whatever the ticket width, so it
                 ' matches the 40-column tax table lines below.
-                texto = CapaUtil.zFormatStr.sString(Traduc(6118) & EtiquetaIva, 40, CapaUtil.zFormatStr.TipoAlineado.Centro)
+                texto = CapaUtil.zFormatStr.sString(Traduc(6118) & NombreImpuesto, 40, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 cli_imp.EscribirTexto(texto)
                 cli_imp.EscribirTexto(" ")
-                texto2 = CapaUtil.zFormatStr.sString("    % " & EtiquetaTipo & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & EtiquetaIva, 40, CapaUtil.zFormatStr.TipoAlineado.Centro)
+                texto2 = CapaUtil.zFormatStr.sString("    % " & AbreviaturaImpuesto & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & NombreImpuesto, 40, CapaUtil.zFormatStr.TipoAlineado.Centro)
                 cli_imp.EscribirTexto(texto2)
 
                 ' Each block lists only the tax rows whose NumericoInt1 equals this block's type.
@@ -292,7 +292,7 @@ Public Class SalesReports3
                 cli_imp.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
 
-            If ImprimirHora Then
+            If MostrarHoraImpresion Then
                 cli_imp.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString())
             End If
 

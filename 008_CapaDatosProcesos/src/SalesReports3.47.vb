@@ -72,7 +72,7 @@ Partial Public Class SalesReports3
 				Impresion.EscribirTexto(Parametro("DescTermFin"))
 			End If
 
-			If blnGrupos Then
+			If MostrarHoraImpresion Then
 				Impresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 			End If
 			If HayQueNumerar Then

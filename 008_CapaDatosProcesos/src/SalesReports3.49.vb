@@ -240,7 +240,7 @@ Partial Public Class SalesReports3
                 Impresion.EscribirTexto(DescFiltro)
             End If
 
-            If aaya Then Impresion.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then Impresion.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
             If HayQueNumerar Then
                 ' The terminal number printed is derived from the initial terminal only.

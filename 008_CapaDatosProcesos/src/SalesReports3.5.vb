@@ -93,7 +93,7 @@ Partial Public Class SalesReports3
             End If
 
             ' The print time is added only for AdmInformes.
-            If AdmInformes Then
+            If MostrarHoraImpresion Then
                 clsImpresionGeneral.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 
@@ -151,7 +151,7 @@ Partial Public Class SalesReports3
             clsImpresionGeneral.EscribirTexto(StrLineaTexto)
             StrLineaTexto = sString(Traducs.Traducs.Traduc(5988), VTrabajo.Ancho, TipoAlineado.Centro)
             clsImpresionGeneral.EscribirTexto(StrLineaTexto)
-            StrLineaTexto = sString(Traducs.Traducs.Traduc(5989) & ParamNumCajero, VTrabajo.Ancho, TipoAlineado.Centro)
+            StrLineaTexto = sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, VTrabajo.Ancho, TipoAlineado.Centro)
             clsImpresionGeneral.EscribirTexto(StrLineaTexto)
             clsImpresionGeneral.EscribirTexto(" ")
             StrLineaTexto = sString(Traducs.Traducs.Traduc(5900), VTrabajo.Ancho, TipoAlineado.Centro)

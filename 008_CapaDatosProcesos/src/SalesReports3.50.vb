@@ -67,7 +67,7 @@ Partial Public Class SalesReports3
                 Impress.EscribirTexto(CType(Parametro("DescTermFin"), String))
             End If
 
-            If MostrarHoraListado Then
+            If MostrarHoraImpresion Then
                 Impress.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
             End If
             If HayQueNumerar Then
@@ -304,7 +304,7 @@ Partial Public Class SalesReports3
 
                     For BoCont As Integer = 0 To 99
                         If VBase(BoCont) <> 0 Then
-                            _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, m_VIdioma, " ", " ", VTerminal)
+                            _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, NombreImpuesto, " ", " ", VTerminal)
                         End If
                     Next
 
@@ -441,7 +441,7 @@ Partial Public Class SalesReports3
             ' runs for Terminal = 0.
             For BoCont As Integer = 0 To 99
                 If VBase(BoCont) <> 0 Then
-                    _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, m_VIdioma, " ", " ", VTerminal)
+                    _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, NombreImpuesto, " ", " ", VTerminal)
                 End If
             Next
 

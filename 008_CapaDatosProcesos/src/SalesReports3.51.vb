@@ -136,7 +136,7 @@ Partial Public Class SalesReports3
 
                 imp.EscribirTexto(cadSerie)
 
-                If MostrarHora Then
+                If MostrarHoraImpresion Then
 
                     imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
 
@@ -158,7 +158,7 @@ Partial Public Class SalesReports3
 
                 'Titulo 2
                 imp.EscribirTexto(Traducs.Traducs.Traduc(5032) & "                " & Traducs.Traducs.Traduc(4068) &
-                                  "   " & DESCRIVA & "     " & Traducs.Traducs.Traduc(3777) & " R " & Traducs.Traducs.Traduc(4189))
+                                  "   " & NombreImpuesto & "     " & Traducs.Traducs.Traduc(3777) & " R " & Traducs.Traducs.Traduc(4189))
 
                 imp.EscribirTexto(Variables.Ralla)
 
@@ -206,11 +206,11 @@ Partial Public Class SalesReports3
                 imp.EscribirTexto(Variables.Ralla)
 
                 'Desglose IVA
-                imp.EscribirTexto(sString(Traducs.Traducs.Traduc(6121) & DESCRIVA, Variables.Ancho, TipoAlineado.Centro))
+                imp.EscribirTexto(sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, Variables.Ancho, TipoAlineado.Centro))
                 imp.EscribirTexto(" ")
 
-                imp.EscribirTexto("% " & DESCRIVAC & "       " & Traducs.Traducs.Traduc(4068) &
-                                  "      " & Traducs.Traducs.Traduc(6122) & " " & DESCRIVA)
+                imp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) &
+                                  "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
 
                 For Each filaIva In dtIva
 

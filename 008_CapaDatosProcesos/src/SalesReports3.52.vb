@@ -412,7 +412,7 @@ Partial Public Class SalesReports3
 
             impresion.EscribirTexto(Tv.Ralla)
             impresion.EscribirTexto(Traducs.Traducs.Traduc(3369).ToUpper & "      " & Traducs.Traducs.Traduc(6543))
-            impresion.EscribirTexto(Traducs.Traducs.Traduc(4068) & "           %       " & TaxName & "      " & Traducs.Traducs.Traduc(3777) & " N.D.")
+            impresion.EscribirTexto(Traducs.Traducs.Traduc(4068) & "           %       " & NombreImpuesto & "      " & Traducs.Traducs.Traduc(3777) & " N.D.")
             impresion.EscribirTexto(Tv.Ralla)
             For Each av In Me.GeneralTable
                 ' The date is printed once per day. This relies on GeneralTable rows having been
@@ -457,9 +457,9 @@ Partial Public Class SalesReports3
 
             impresion.EscribirTexto(bCad1 & "       " & bCad2 & " " & bCad3)
             impresion.EscribirTexto(Tv.Ralla)
-            impresion.EscribirTexto(CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6121) & TaxName, Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
+            impresion.EscribirTexto(CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, Tv.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
             impresion.EscribirTexto(" ")
-            impresion.EscribirTexto("% " & TaxRateName & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & TaxName)
+            impresion.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
             ' Prints one line per distinct rate from the overall summary, with the rate formatted
             ' as a percentage.
             For Each at As DsInformes.IvaRow In Me.IvaTable

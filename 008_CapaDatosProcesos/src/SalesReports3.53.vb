@@ -69,7 +69,7 @@ Partial Public Class SalesReports3
                 Impresora.EscribirTexto(Parametro("DescTermFin"))
             End If
             ' The print time is shown only when HoraImpresion is set.
-            If HoraImpresion Then Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
             If NumerarTickets Then
                 ' The listing number is taken for the initial terminal only, even when a range of
                 ' terminals is printed.

@@ -96,7 +96,7 @@ Partial Public Class SalesReports3
                 pImp.EscribirTexto(Traduc(4270) & CStr(Terminales(I)))
                 ListadoPorTerminal = TerminalMaintenanceValidator.TituloTerminal(Terminales(I))
                 pImp.EscribirTexto(ListadoPorTerminal)
-                If mImprimirHora Then
+                If MostrarHoraImpresion Then
                     pImp.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If
 
@@ -108,7 +108,7 @@ Partial Public Class SalesReports3
                 End If
                 pImp.EscribirTexto(pVar.Ralla)
 
-                pImp.EscribirTexto(Traduc(5032) & "                " & Traduc(4068) & "   " & MonedaPpal & "     " & Traduc(3777) & " R HAB.")
+                pImp.EscribirTexto(Traduc(5032) & "                " & Traduc(4068) & "   " & NombreImpuesto & "     " & Traduc(3777) & " R HAB.")
                 pImp.EscribirTexto(pVar.Ralla)
                 For Each rData In Me.dtDocCabe1
                     If rData.Terminal = Terminales(I) Then
@@ -156,9 +156,9 @@ Partial Public Class SalesReports3
                 pImp.EscribirTexto(pVar.Ralla)
 
 
-                pImp.EscribirTexto(zFormatStr.sString(Traduc(6121) & MonedaPpal, pVar.Ancho, zFormatStr.TipoAlineado.Centro))
+                pImp.EscribirTexto(zFormatStr.sString(Traduc(6121) & NombreImpuesto, pVar.Ancho, zFormatStr.TipoAlineado.Centro))
                 pImp.EscribirTexto(" ")
-                pImp.EscribirTexto("% " & MonedaSecu & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & MonedaPpal)
+                pImp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto)
                 ' Only breakdown rows for the current terminal are printed, and the rest of dtIva
                 ' is ignored here.
                 For Each rEmp In Me.dtIva

@@ -142,7 +142,7 @@ Partial Public Class SalesReports3
                 If terminal <> 0 And Documentos.Terminal <> terminal Then
                     For term1 = 0 To 99
                         If iva_base(term1) <> 0 Then
-                            azjp.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, aayk, " ", " ", terminal)
+                            azjp.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
                         End If
                     Next
 
@@ -283,7 +283,7 @@ Partial Public Class SalesReports3
             ' would be summarized.
             For term1 = 0 To 99
                 If iva_base(term1) <> 0 Then
-                    azjp.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, aayk, " ", " ", terminal)
+                    azjp.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
                 End If
             Next
 
@@ -428,7 +428,7 @@ Partial Public Class SalesReports3
 
                 TxtTerminal = TerminalMaintenanceValidator.akeb(TerminalesFichero(term))
                 Imp.EscribirTexto(TxtTerminal)
-                If aaya Then
+                If MostrarHoraImpresion Then
                     Imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & CType(DateTime.Now, Date).ToLongTimeString)
                 End If
 
@@ -445,7 +445,7 @@ Partial Public Class SalesReports3
                 End If
 
                 Imp.EscribirTexto(vt.Ralla)
-                Imp.EscribirTexto(Traducs.Traducs.Traduc(5032) & "                " & Traducs.Traducs.Traduc(4068) & "   " & aayk & "     " & Traducs.Traducs.Traduc(3777) & " R FP")
+                Imp.EscribirTexto(Traducs.Traducs.Traduc(5032) & "                " & Traducs.Traducs.Traduc(4068) & "   " & NombreImpuesto & "     " & Traducs.Traducs.Traduc(3777) & " R FP")
                 Imp.EscribirTexto(vt.Ralla)
 
                 For Each Documentos In azjo.Rows
@@ -488,9 +488,9 @@ Partial Public Class SalesReports3
 
                 'Resumen de IVa equivalentes
 
-                Imp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & aayk, vt.Ancho, zFormatStr.TipoAlineado.Centro))
+                Imp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, vt.Ancho, zFormatStr.TipoAlineado.Centro))
                 Imp.EscribirTexto(" ")
-                Imp.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & aayk)
+                Imp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
                 For Each iva_impIva In azjp.Select()
                     If iva_impIva.Terminal = TerminalesFichero(term) Then
                         Base1 = zFormatStr.sDecimal(iva_impIva.Numerico1, zFormatStr.TipoDecimales.No_Usar, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)

@@ -85,7 +85,7 @@ Partial Public Class SalesReports3
                         If bases(i) <> 0 Then
                             ' Each slot with a base becomes one summary row tagged with Term.
                             ' WriteReportBody selects these rows by terminal.
-                            DtIva.axgc(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, TextoIva, " ", " ", Term)
+                            DtIva.axgc(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, NombreImpuesto, " ", " ", Term)
                         End If
                     Next
 
@@ -175,7 +175,7 @@ Partial Public Class SalesReports3
             ' slots are written here.
             For i = 0 To 99
                 If bases(i) <> 0 Then
-                    DtIva.axgc(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, TextoIva, " ", " ", Term)
+                    DtIva.axgc(i, zSQL.FechaMinima, ivas(i), bases(i), vs(i), 0, 0, 0, NombreImpuesto, " ", " ", Term)
 
                 End If
             Next
@@ -266,7 +266,7 @@ Partial Public Class SalesReports3
                 DescTerminales = TerminalMaintenanceValidator.akeb(Terminales2(Contaux))
                 Imp.EscribirTexto(DescTerminales)
 
-                If HoraDoc Then Imp.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
+                If MostrarHoraImpresion Then Imp.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
                 If PintarN Then
                     ' The number always comes from TerminalInicial, not from this block's
@@ -277,7 +277,7 @@ Partial Public Class SalesReports3
 
 
                 Imp.EscribirTexto(Z.Ralla)
-                Imp.EscribirTexto(Traduc(5032) & "                " & Traduc(4068) & "   " & TextoIva & "     " & Traduc(3777) & " R")
+                Imp.EscribirTexto(Traduc(5032) & "                " & Traduc(4068) & "   " & NombreImpuesto & "     " & Traduc(3777) & " R")
                 Imp.EscribirTexto(Z.Ralla)
 
                 For Each Fila In DtDocCabe1
@@ -320,9 +320,9 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(Traduc(3777) & Txt1 & " " & Txt2 & " " & Txt3)
                 Imp.EscribirTexto(Z.Ralla)
 
-                Imp.EscribirTexto(zFormatStr.sString(Traduc(6121) & TextoIva, Z.Ancho, zFormatStr.TipoAlineado.Centro))
+                Imp.EscribirTexto(zFormatStr.sString(Traduc(6121) & NombreImpuesto, Z.Ancho, zFormatStr.TipoAlineado.Centro))
                 Imp.EscribirTexto(" ")
-                Imp.EscribirTexto("% " & TextoDescuentoCorto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & TextoIva)
+                Imp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto)
 
                 For Each FilaIva In DtIva
                     If FilaIva.Terminal = Terminales2(Contaux) Then

@@ -374,7 +374,7 @@ Partial Public Class SalesReports3
                 ImpresionGeneral.EscribirTexto(FiltroParamTexto)
             End If
 
-            If MostrarHora Then
+            If MostrarHoraImpresion Then
                 ImpresionGeneral.EscribirTexto(Traducs.Traducs.Traduc(5896) + Date.Now.ToLongTimeString)
             End If
 
@@ -434,7 +434,7 @@ Partial Public Class SalesReports3
             Desc = zFormatStr.sString(Traducs.Traducs.Traduc(5988), VarT.Ancho, 2)
             ImpresionGeneral.EscribirTexto(Desc)
 
-            Desc = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & TextoPie, VarT.Ancho, 2)
+            Desc = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, VarT.Ancho, 2)
             ImpresionGeneral.EscribirTexto(Desc)
 
 

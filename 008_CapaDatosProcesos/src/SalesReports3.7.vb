@@ -79,7 +79,7 @@ Partial Public Class SalesReports3
             End If
 
 
-            If aaya Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             If hayQueNumerar = True Then
                 ' The number printed is worked out from the initial terminal, so TerminalInicial
@@ -91,7 +91,7 @@ Partial Public Class SalesReports3
             ' With Ancho = 56 this gives 29. A row is then 29 + 3 × (1 + 8) = 56 characters.
             Dim anchoTo As Integer = trabajo.Ancho - 27
             Dim cabecera As String
-            If aayd = 1 Then
+            If CodigoODescripcion = 1 Then
                 cabecera = Traducs.Traducs.Traduc(3428).ToUpper
             Else
                 cabecera = Traducs.Traducs.Traduc(5985).ToUpper
@@ -153,8 +153,8 @@ Partial Public Class SalesReports3
 
                 ' The first column follows the same aayd choice as the heading, a numeric code
                 ' when 1 and the Cadena1 text when 2.
-                If aayd = 1 Then s1 = zFormatStr.sDecimal(fila.Numerico3, zFormatStr.TipoDecimales.Entero, 0, True, False, anchoTo, zFormatStr.TipoAlineado.Izquierda)
-                If aayd = 2 Then s1 = zFormatStr.sString(fila.Cadena1, anchoTo, zFormatStr.TipoAlineado.Izquierda)
+                If CodigoODescripcion = 1 Then s1 = zFormatStr.sDecimal(fila.Numerico3, zFormatStr.TipoDecimales.Entero, 0, True, False, anchoTo, zFormatStr.TipoAlineado.Izquierda)
+                If CodigoODescripcion = 2 Then s1 = zFormatStr.sString(fila.Cadena1, anchoTo, zFormatStr.TipoAlineado.Izquierda)
                 s2 = zFormatStr.sDecimal(fila.Numerico1, zFormatStr.TipoDecimales.Cifras, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                 s3 = zFormatStr.sDecimal(fila.Numerico2, zFormatStr.TipoDecimales.Valor, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
                 s4 = zFormatStr.sDecimal(fila.Numerico4, zFormatStr.TipoDecimales.Valor, 2, True, False, 8, zFormatStr.TipoAlineado.Derecha)
@@ -212,7 +212,7 @@ Partial Public Class SalesReports3
             impresion.EscribirTexto(s1)
             s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5988), trabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             impresion.EscribirTexto(s1)
-            s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & aayk, trabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+            s1 = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, trabajo.Ancho, zFormatStr.TipoAlineado.Centro)
             impresion.EscribirTexto(s1)
 
             impresion.EscribirTexto(" ")

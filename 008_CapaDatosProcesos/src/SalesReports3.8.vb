@@ -88,7 +88,7 @@ Partial Public Class SalesReports3
                 ini.EscribirTexto(auxFiltro)
             End If
 
-            If aaya Then
+            If MostrarHoraImpresion Then
                 ini.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
             End If
             'Fin cabecera impresión
@@ -103,7 +103,7 @@ Partial Public Class SalesReports3
             Dim ancho2 As Integer = v.Ancho - 18
             Dim sw As String
             Dim grupoImpreso As Decimal
-            If aayd = 1 Then
+            If CodigoODescripcion = 1 Then
                 sw = Traduc(3428)
             Else
                 sw = Traduc(5985)
@@ -164,8 +164,8 @@ Partial Public Class SalesReports3
                 End If
                 ' aayd 1 prints the numeric field Numerico3 and aayd 2 prints the text field
                 ' Cadena1, each ancho2 wide.
-                If aayd = 1 Then imp = CapaUtil.zFormatStr.sDecimal(ventasRow.Numerico3, 0, 0, True, False, ancho2, 0)
-                If aayd = 2 Then imp = CapaUtil.zFormatStr.sString(ventasRow.Cadena1, ancho2, 0)
+                If CodigoODescripcion = 1 Then imp = CapaUtil.zFormatStr.sDecimal(ventasRow.Numerico3, 0, 0, True, False, ancho2, 0)
+                If CodigoODescripcion = 2 Then imp = CapaUtil.zFormatStr.sString(ventasRow.Cadena1, ancho2, 0)
                 unidades = CapaUtil.zFormatStr.sDecimal(ventasRow.Numerico1, 3, 3, True, False, 8, 1)
                 importe = CapaUtil.zFormatStr.sDecimal(ventasRow.Numerico2, 6, 2, True, False, 8, 1)
                 ini.EscribirTexto(imp & " " & unidades & " " & importe)
@@ -212,7 +212,7 @@ Partial Public Class SalesReports3
             imp = CapaUtil.zFormatStr.sString(Traduc(5988), v.Ancho, 2)
             ini.EscribirTexto(imp)
 
-            imp = CapaUtil.zFormatStr.sString(Traduc(5989) & aayk, v.Ancho, 2)
+            imp = CapaUtil.zFormatStr.sString(Traduc(5989) & NombreImpuesto, v.Ancho, 2)
             ini.EscribirTexto(imp)
 
             ini.EscribirTexto(" ")

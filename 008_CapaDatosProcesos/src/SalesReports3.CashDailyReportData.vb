@@ -93,7 +93,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(4270) + CStr(a_Terminales(k)))
                 Cadena = TerminalMaintenanceValidator.akeb(a_Terminales(k))
                 oS.EscribirTexto(Cadena)
-                If aaya Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
+                If MostrarHoraImpresion Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
                 If Numerar Then
                     ' The printed terminal number comes from TerminalInicial, so it is the same in
                     ' every block.

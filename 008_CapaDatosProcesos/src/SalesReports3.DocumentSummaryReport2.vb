@@ -84,7 +84,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(4270) & CStr(a_Terminales(k)))
                 Cadena = TerminalMaintenanceValidator.akeb(a_Terminales(k))
                 oS.EscribirTexto(Cadena)
-                If aaya Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
+                If MostrarHoraImpresion Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
                 If Numerar Then
                     ' The printed terminal number comes from TerminalInicial, so it is the same in
                     ' every block.
@@ -92,7 +92,7 @@ Partial Public Class SalesReports3
                     oS.EscribirTexto(Traduc(5897) + CStr(TerminalImpresion))
                 End If
                 oS.EscribirTexto(VarTrabajo.Ralla)
-                oS.EscribirTexto(Traduc(5032) + "                " + Traduc(4068) + "   " + aayk + "     " + Traduc(3777) + " R")
+                oS.EscribirTexto(Traduc(5032) + "                " + Traduc(4068) + "   " + NombreImpuesto + "     " + Traduc(3777) + " R")
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 ' All of azfw is read again for each terminal, and only rows of the current one
                 ' are printed and summed.

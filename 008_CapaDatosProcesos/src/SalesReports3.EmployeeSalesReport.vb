@@ -329,7 +329,7 @@ Partial Public Class SalesReports3
                 End If
                 xImp.EscribirTexto(DescripFiltro)
             End If
-            If aaya Then
+            If MostrarHoraImpresion Then
                 xImp.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString())
             End If
             If RepetirNumero Then

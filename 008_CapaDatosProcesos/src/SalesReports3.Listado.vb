@@ -135,7 +135,7 @@ Partial Public Class SalesReports3
                     For nIVA = 0 To 99
                         If aBaseIVA(nIVA) <> 0 Then
                             nLineaIva += 1
-                            DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, nTipoIva, sSerieAnt, "", nTerminalAnt)
+                            DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, NombreImpuesto, sSerieAnt, "", nTerminalAnt)
                         End If
                     Next
                     For nIVA = 0 To 99
@@ -252,7 +252,7 @@ Partial Public Class SalesReports3
                 For nIVA = 0 To 99
                     If aBaseIVA(nIVA) <> 0 Then
                         nLineaIva += 1
-                        DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, nTipoIva, sSerieAnt, "", nTerminalAnt)
+                        DtIvas.AgregarLineaIva(nLineaIva, CapaUtil.zSQL.FechaMinima, aIVA(nIVA), aBaseIVA(nIVA), aImporteIVA(nIVA), nTipoAnt, 0, 0, NombreImpuesto, sSerieAnt, "", nTerminalAnt)
                     End If
                 Next
                 For nIVA = 0 To 99

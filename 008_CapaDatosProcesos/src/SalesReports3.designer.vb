@@ -79,7 +79,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(StrNumter)
 
 
-                If MostrarHora Then
+                If MostrarHoraImpresion Then
                     Imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
                 End If
 
@@ -125,7 +125,7 @@ Partial Public Class SalesReports3
                 Cadena = zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, Vt.Ancho, zFormatStr.TipoAlineado.Centro)
                 Imp.EscribirTexto(Cadena)
                 Imp.EscribirTexto(" ")
-                Imp.EscribirTexto("% " & AbrevImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
+                Imp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
 
                 For Each IvaRow In DtIvas
                     If IvaRow.Terminal = Terminales(iteTerMin) Then

@@ -246,7 +246,7 @@ Partial Public Class SalesReports3
 				Imp.EscribirTexto(Traducs.Traducs.Traduc(13614) & Parametro("TerminalFinal"))
 				Imp.EscribirTexto(Parametro("DescTermFin"))
 			End If
-			If ImprimirHora Then Imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
+			If MostrarHoraImpresion Then Imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 
 			If NumerarCierres = True Then
 				' The closing number is always read for TerminalInicial, even when a range or

@@ -98,7 +98,7 @@ Partial Public Class SalesReports3
 
                 End If
 
-                If aaya Then
+                If MostrarHoraImpresion Then
 
                     impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 

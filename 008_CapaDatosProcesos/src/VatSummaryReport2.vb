@@ -539,7 +539,7 @@ Partial Public Class SalesReports3
                 ImpGral.EscribirTexto(Parametro("DescTermFin"))
             End If
 
-            If ImprimeHora Then ImpGral.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then ImpGral.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
             If HayQueNumerar Then
                 ' Only TerminalInicial is used, whatever the listing option.
@@ -551,7 +551,7 @@ Partial Public Class SalesReports3
             ImpGral.EscribirTexto(varT.Ralla)
 
             ImpGral.EscribirTexto(Traduc(3369).ToUpper())
-            ImpGral.EscribirTexto(Traduc(4068) & "           %       " & SimboloMoneda & "      " & Traduc(3777))
+            ImpGral.EscribirTexto(Traduc(4068) & "           %       " & NombreImpuesto & "      " & Traduc(3777))
             ImpGral.EscribirTexto(varT.Ralla)
 
             'RECORRO LAS CUENTAS
@@ -599,9 +599,9 @@ Partial Public Class SalesReports3
 
             ImpGral.EscribirTexto(varT.Ralla)
 
-            ImpGral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6121) & SimboloMoneda, varT.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
+            ImpGral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6121) & NombreImpuesto, varT.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
             ImpGral.EscribirTexto(" ")
-            ImpGral.EscribirTexto("% " & TextoIva & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & SimboloMoneda)
+            ImpGral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto)
 
             For Each FilaIva As DsInformes.IvaRow In TablaIva
 

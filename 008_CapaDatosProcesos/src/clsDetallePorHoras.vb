@@ -399,7 +399,7 @@ Inherits ParameterListing
 
         End If
 
-        If aaya Then ImpresionG.EscribirTexto(Traduc(5896) &
+        If MostrarHoraImpresion Then ImpresionG.EscribirTexto(Traduc(5896) &
                                               Date.Now.ToLongTimeString)
 
         '-------------------
