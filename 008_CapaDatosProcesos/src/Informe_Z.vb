@@ -92,7 +92,7 @@ Partial Public Class CashCountReport
         'PRIMER APARTADO
         Imp.EscribirTexto("")
 
-        drGeneral = azem.Select("Codigo = 1")
+        drGeneral = TablaCierreTurno.Select("Codigo = 1")
         ' Continues only if at least one row has Codigo = 1, and only the first such row is read.
         ' With no such row the whole first section, including its closing rule, is skipped and the
         ' report goes straight to the payment-method detail.
@@ -273,7 +273,7 @@ Partial Public Class CashCountReport
         ' Each later section starts its sum from zero. An empty table still prints the heading and
         ' a total of 0.00.
         Importe = 0
-        For Each drFP In azen
+        For Each drFP In TablaDesgloseCaja
             Cadena1 = CapaUtil.zFormatStr.sString(drFP.Cadena1, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             Cadena2 = CapaUtil.zFormatStr.sDecimal(drFP.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
@@ -289,7 +289,7 @@ Partial Public Class CashCountReport
         Imp.EscribirTexto("")
 
         Importe = 0
-        For Each drIva In azeo
+        For Each drIva In TablaArqueo
             Cadena1 = CapaUtil.zFormatStr.sString(drIva.Cadena1, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             Cadena2 = CapaUtil.zFormatStr.sDecimal(drIva.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)
@@ -307,7 +307,7 @@ Partial Public Class CashCountReport
         Importe = 0
         ' This total is printed under its own caption, Traduc(6788), rather than the caption
         ' Traduc(3777) used by the other sections.
-        For Each drDeparPlus In azep
+        For Each drDeparPlus In TablaDescuadre
             Cadena1 = CapaUtil.zFormatStr.sString(drDeparPlus.Cadena1, VarTrabajo.Ancho - 12, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             Cadena2 = CapaUtil.zFormatStr.sDecimal(drDeparPlus.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Moneda, 2, True, False, 12, CapaUtil.zFormatStr.TipoAlineado.Derecha)
             Imp.EscribirTexto(Cadena1 & Cadena2)

@@ -67,6 +67,19 @@ Partial Public Class ParameterListing
     End Sub
 
     ''' <summary>
+    ''' The concept (Num_Concepto) of the cash line of a terminal, date and line number; 0 when
+    ''' there is no such line. The cash listings reverse the sub-lines of concept 108 (refunds).
+    ''' </summary>
+    Protected Function ObtenerNumConcepto(ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Linea As Decimal) As Decimal
+        Dim Lineas As New DataTable
+        Using TaLinea As New zTableAdapter
+            TaLinea.FillConParametros(Lineas, "Num_Concepto", "Caja_Lineas", "Terminal = @Terminal AND Fecha = @Fecha AND Linea = @Linea", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", Terminal), New SqlClient.SqlParameter("@Fecha", Fecha), New SqlClient.SqlParameter("@Linea", Linea)})
+        End Using
+        If Lineas.Rows.Count = 0 OrElse IsDBNull(Lineas.Rows(0)(0)) Then Return 0
+        Return CDec(Lineas.Rows(0)(0))
+    End Function
+
+    ''' <summary>
     ''' Prints the listing as text on the report printer chosen by ConfigurarImpresion. Nothing
     ''' prints when that printer is not in the Impresoras table.
     ''' </summary>

@@ -16,7 +16,7 @@ Partial Public Class SalesReports3
 
             Dim v_LeerDocumentosPorFecha As PrintMode = CType(CInt(ParametroSQL("LeerDocumentosPorFecha")), PrintMode)
             Dim CampoFecha As String
-            If v_LeerDocumentosPorFecha = PrintMode.FechaContable Then
+            If v_LeerDocumentosPorFecha = PrintMode.Normal Then
                 CampoFecha = "Fecha"
             Else
                 CampoFecha = "Fecha_Sistema"
@@ -57,7 +57,7 @@ Partial Public Class SalesReports3
             End If
 
             Dim v_Campos As String
-            If v_LeerDocumentosPorFecha = PrintMode.FechaContable Then
+            If v_LeerDocumentosPorFecha = PrintMode.Normal Then
                 v_Campos = "Terminal,Fecha,Numero_Documento,Serie,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5"
             Else
                 ' The alias keeps the column named Fecha, so the report reads one field whichever

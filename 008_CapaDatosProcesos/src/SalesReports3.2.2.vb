@@ -223,7 +223,7 @@ Partial Public Class SalesReports3
             sCadena = CapaUtil.zFormatStr.sString(Traduc(5988), VT.Ancho, zFormatStr.TipoAlineado.Centro)
             oPDE.EscribirTexto(sCadena)
 
-            sCadena = CapaUtil.zFormatStr.sString(Traduc(5989) & Me.PrefijoCierre, VT.Ancho, zFormatStr.TipoAlineado.Centro)
+            sCadena = CapaUtil.zFormatStr.sString(Traduc(5989) & Me.NombreImpuesto, VT.Ancho, zFormatStr.TipoAlineado.Centro)
             oPDE.EscribirTexto(sCadena)
             oPDE.EscribirTexto(" ")
             sCadena = CapaUtil.zFormatStr.sString(Traduc(5900), VT.Ancho, zFormatStr.TipoAlineado.Centro)

@@ -18,6 +18,8 @@ Imports Traducs.Traducs
 Partial Public Class SalesReports3
     Public Class ListingReportBase
         Inherits ParameterListing
+        Protected SummaryRows As New DsInformes.DeparPlusDataTable
+
 
 
         ''' <summary>

@@ -9,6 +9,8 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class GeneralListing
         Inherits ParameterListing
+        Private ReportSummaryTable As New DsInformes.GeneralDataTable
+
 
         Protected Overrides Sub ImprimirListado(ByVal Datos As CapaUtil.zClsListado.VarTrabajo, ByVal Printer As PrintSettings, ByVal ET As zClsImpresionGeneral)
             Dim dr As DsInformes.GeneralRow

@@ -15,7 +15,7 @@ Partial Public Class SalesReports3
             ' Chooses which date column the date range filters on and which one is shown as Fecha.
             Dim tFechaTicket As PrintMode = ParametroSQL("LeerDocumentosPorFecha")
             Dim cFechaTicket As String
-            If tFechaTicket = PrintMode.Emision Then
+            If tFechaTicket = PrintMode.Normal Then
                 cFechaTicket = "Fecha"
             Else
                 cFechaTicket = "Fecha_Sistema"
@@ -50,7 +50,7 @@ Partial Public Class SalesReports3
             End If
 
             Dim cCampos As String
-            If tFechaTicket = PrintMode.Emision Then
+            If tFechaTicket = PrintMode.Normal Then
                 cCampos = "Terminal,Fecha,Numero_Documento,Serie,Nombre_Cliente,CIF_Cliente,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3," &
             "Importe_IVA4,Importe_IVA5,Fecha_Fra_Rectificada,Fra_Rectificada"
             Else

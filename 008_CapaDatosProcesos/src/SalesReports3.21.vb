@@ -27,7 +27,7 @@ Partial Public Class SalesReports3
 			' or Fecha_Sistema.
 			Dim modoLectura As PrintMode = CType(CInt(ParametroSQL("LeerDocumentosPorFecha")), PrintMode)
 			Dim campoFecha As String
-			If modoLectura = PrintMode.Documento Then campoFecha = "Fecha" Else campoFecha = "Fecha_Sistema"
+			If modoLectura = PrintMode.Normal Then campoFecha = "Fecha" Else campoFecha = "Fecha_Sistema"
 
 			Dim filtro As String = ""
 			' The filter is built only when OpcionListar is the quoted 'T'. A Turno of 'T' means
@@ -63,7 +63,7 @@ Partial Public Class SalesReports3
 			Dim serieAnterior As String
 			Dim cortarTrasDocumento As Boolean
 
-			If modoLectura = PrintMode.Documento Then
+			If modoLectura = PrintMode.Normal Then
 				For Each fila In azdt
 					If fila.Fecha <> fechaAnterior Then
 						fechaAnterior = fila.Fecha

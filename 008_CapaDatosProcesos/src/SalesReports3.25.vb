@@ -108,7 +108,7 @@ Partial Public Class SalesReports3
             Dim Numerico2 As Decimal
 
             ' Rows print by descending quantity, Numerico1. Both totals add up every printed row.
-            For Each Linea In TablaDeparPlus.Select("", "Numerico1 DESC")
+            For Each Linea In SummaryRows.Select("", "Numerico1 DESC")
 
                 If CodigoODescripcion = 1 Then
                     ' Presentation 1 prints the numeric code, Numerico3, in the description
@@ -162,6 +162,8 @@ Partial Public Class SalesReports3
     ''' codes.
     ''' </summary>
     Public Class CancellationsReport : Inherits ParameterListing
+        Private TablaAnulaciones As New CapaDatos.DsAnulaciones.AnulacionesDataTable
+
 
         ''' <summary>
         ''' Writes the shared header, one block per date with per-line flags and reasons, the date

@@ -10,6 +10,8 @@ Partial Public Class SalesReports3
     ''' <remarks>LISTADO DE LINEAS ANULADAS - AP.09.8</remarks>
     Public Class VoidedOrdersReport
         Inherits ParameterListing
+        Private TablaAnulaciones As New DsAnulaciones.AnulacionesDataTable
+
 
         ''' <summary>
         ''' Prints the voided lines grouped by room and table, with a subtotal per group and a
@@ -123,7 +125,7 @@ Partial Public Class SalesReports3
             ' The sort on Salon and Mesa is required because a group break is found only by
             ' comparing with the previous row. Unsorted rows would split one table into several
             ' groups, each with its own subtotal.
-            For Each drLinea In azeg.Select("", "Salon,Mesa,Hora_Anulacion")
+            For Each drLinea In TablaAnulaciones.Select("", "Salon,Mesa,Hora_Anulacion")
 
                 drAnulaciones = DirectCast(drLinea, DsAnulaciones.AnulacionesRow)
 
@@ -233,6 +235,11 @@ Partial Public Class SalesReports3
     ''' <summary>Listado de Totales FP por Turno.</summary>
     Public Class CashClosingPrinter
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.General1DataTable
+        Private TablaFormasPago As New DsInformes.FpDataTable
+        Private TablaIvas As New DsInformes.IvaDataTable
+        Private TablaDependientes As New DsInformes.DeparPlusDataTable
+
 
         ''' <summary>
         ''' Builds the data for the cash-closing report: totals per payment form, cash breakdown,
@@ -333,7 +340,7 @@ Partial Public Class SalesReports3
                 dNumAperturas(17) = ParametroDec("DEPOSITO")
 
                 '<<Insertamos los resultados Totales por FP
-                azei.axhm(1D, zSQL.FechaMinima(), dNumAperturas(1), dNumAperturas(4), dNumAperturas(7), _
+                TablaGeneral.axhm(1D, zSQL.FechaMinima(), dNumAperturas(1), dNumAperturas(4), dNumAperturas(7), _
                           dNumAperturas(10), dNumAperturas(11), dNumAperturas(12), dNumAperturas(13), dNumAperturas(14), dNumAperturas(15), dNumAperturas(16), _
                           iPersonas(1), iPersonas(2), iPersonas(3), iPersonas(4), iPersonas(5), iPersonas(6), dNumAperturas(17), _
                           iPersonas(7), iPersonas(8), dNumAperturas(19), dNumAperturas(18), "", "", "", "", "", "", "", "", "", dNumAperturas(20), 0D, 0D, 0D, 0D)
@@ -357,7 +364,7 @@ Partial Public Class SalesReports3
                             dImporte2(i) += dNumAperturas(17) 'Deposito
                         End If
                         dTotalCaja = dTotalCaja + dImporte2(i)
-                        azej.axfs(i, zSQL.FechaMinima(), dImporte2(i), 0D, 0D, 0, 0, 0, sConcepto2(i), "", "", 0D)
+                        TablaFormasPago.axfs(i, zSQL.FechaMinima(), dImporte2(i), 0D, 0D, 0, 0, 0, sConcepto2(i), "", "", 0D)
                     End If
                 Next
 
@@ -369,7 +376,7 @@ Partial Public Class SalesReports3
                     sConcepto2(1) = Traducs.Traducs.Traduc(6762)
                     dImporte2(1) = dNumAperturas(17) 'Deposito
                     dTotalCaja = dTotalCaja + dImporte2(1)
-                    azej.axfs(i, zSQL.FechaMinima(), dImporte2(1), 0D, 0D, 0, 0, 0, sConcepto2(1), "", "", 0D)
+                    TablaFormasPago.axfs(i, zSQL.FechaMinima(), dImporte2(1), 0D, 0D, 0, 0, 0, sConcepto2(1), "", "", 0D)
                 End If
 
                 'Calculamos el Desglose de la Cuadratura FP (Arqueo)
@@ -392,7 +399,7 @@ Partial Public Class SalesReports3
                         sFormaPago = PaymentFormNames.FindPaymentMethod(drFila.FormaPago)
                         sFormas(drFila.FormaPago) = sFormaPago
                         r += 1
-                        azek.axgc(r, zSQL.FechaMinima(), drFila.Importe, 0D, 0D, drFila.FormaPago, 0, 0, sFormaPago, "", "", 0D)
+                        TablaIvas.axgc(r, zSQL.FechaMinima(), drFila.Importe, 0D, 0D, drFila.FormaPago, 0, 0, sFormaPago, "", "", 0D)
                     End If
                 Next
 
@@ -416,7 +423,7 @@ Partial Public Class SalesReports3
                         ' computed gives 20. A form that is only counted shows its full counted
                         ' amount.
                         dSubtotal = dImportes(c) - dImporte2(c)
-                        azel.axgm(c, zSQL.FechaMinima(), dSubtotal, 0D, 0D, 0, 0, 0, sFormaC, "", "", 0D)
+                        TablaDependientes.axgm(c, zSQL.FechaMinima(), dSubtotal, 0D, 0D, 0, 0, 0, sFormaC, "", "", 0D)
                     End If
 
                 Next
@@ -433,10 +440,10 @@ Partial Public Class SalesReports3
                 End If
 
                 'Asignamos los datasources para el listado
-                EnlazarListado(azei)
-                EnlazarSublistado("DesgloseCaja", azej)
-                EnlazarSublistado("Arqueo", azek)
-                EnlazarSublistado("Descuadre", azel)
+                EnlazarListado(TablaGeneral)
+                EnlazarSublistado("DesgloseCaja", TablaFormasPago)
+                EnlazarSublistado("Arqueo", TablaIvas)
+                EnlazarSublistado("Descuadre", TablaDependientes)
 
             End If
 

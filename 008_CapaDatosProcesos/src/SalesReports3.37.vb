@@ -205,6 +205,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Partial Public Class SalesReportDataLoader
         Inherits ParameterListing
+        Private vistaDeparPlus As New DsInformes.DeparPlusDataTable
 
         Protected Overrides Sub GenerarDatos()
             Dim vistaInfV As New DsDocumentos.VistaInformesVentaDataTable

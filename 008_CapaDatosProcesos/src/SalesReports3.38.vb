@@ -88,7 +88,7 @@ Public Class SalesReports3
             End If
 
             ' The print time is added only when _hacerdiarios is set.
-            If _hacerdiarios = True Then
+            If MostrarHoraImpresion = True Then
                 ImpGral.EscribirTexto(Traduc(5896) & System.DateTime.Now.ToLongTimeString())
             End If
 
@@ -131,7 +131,7 @@ Public Class SalesReports3
             Dim f_Numerico2 As Decimal
             ' The items print in Numerico3 order. _tipodescbase 1 prints the Numerico3 code and 2
             ' prints Cadena1, both au wide.
-            For Each seg In azgn.Select("", "Numerico3")
+            For Each seg In vistaDeparPlus.Select("", "Numerico3")
 
                 If CodigoODescripcion = 1 Then
                     Linea = sDecimal(seg.Numerico3, 0, 0, True, False, au, TipoAlineado.Izquierda)
@@ -190,6 +190,8 @@ Public Class SalesReports3
     ''' </summary>
     Public Class DailyTicketsReport
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
+
         ''' <summary>
         ''' The filter is built first, then one query groups the rows, and then a control break
         ''' merges them into azgp.
@@ -347,7 +349,7 @@ Public Class SalesReports3
                     ' A key and date pair can come back after a different key has been seen in
                     ' between. When a row already holds that pair, this group's amount and ticket
                     ' count are added to it instead of adding a second row.
-                    For Each Gen_Row In azgp
+                    For Each Gen_Row In TablaGeneral
                         If Gen_Row.NumericoInt5 = CInt(aa_TotAnt) AndAlso Gen_Row.Fecha = aa_DiaAnt Then
                             f = f + Gen_Row.Numerico1
                             i = i + Gen_Row.NumericoInt1
@@ -392,7 +394,7 @@ Public Class SalesReports3
                         End If
                         ' The scan above finds this row again by NumericoInt5 and Fecha, so the
                         ' key and the day must stay in the arguments that fill those fields.
-                        azgp.axgx(aa_LinIni, aa_DiaAnt, f, 0, 0, 0, 0, 0, 0, 0, 0, 0, i, aa_DiaSemana, 0, 0, CInt(aa_TotAnt), aa_TerAnt, "", "", "", "", "", "", "", "", "")
+                        TablaGeneral.axgx(aa_LinIni, aa_DiaAnt, f, 0, 0, 0, 0, 0, 0, 0, 0, 0, i, aa_DiaSemana, 0, 0, CInt(aa_TotAnt), aa_TerAnt, "", "", "", "", "", "", "", "", "")
                     End If
                     ' Both running totals are reset after storing, so the current row below starts
                     ' the next group.
@@ -416,7 +418,7 @@ Public Class SalesReports3
             ' differs. The sentinel check skips this when the query returned no rows.
             If aa_DiaAnt > CDate("01/01/1500") Then
                 Ok = False
-                For Each Gen_Row In azgp
+                For Each Gen_Row In TablaGeneral
                     If Gen_Row.NumericoInt5 = CInt(aa_TotAnt) AndAlso Gen_Row.Fecha = aa_DiaAnt Then
                         f = f + Gen_Row.Numerico1
                         i = i + Gen_Row.NumericoInt1
@@ -457,7 +459,7 @@ Public Class SalesReports3
                     If aa_DiaAnt.DayOfWeek = DayOfWeek.Sunday Then
                         aa_DiaSemana = 7
                     End If
-                    azgp.axgx(aa_LinIni, aa_DiaAnt, f, 0, 0, 0, 0, 0, 0, 0, 0, 0, i, aa_DiaSemana, 0, 0, CInt(aa_TotAnt), aa_TerAnt, "", "", "", "", "", "", "", "", "")
+                    TablaGeneral.axgx(aa_LinIni, aa_DiaAnt, f, 0, 0, 0, 0, 0, 0, 0, 0, 0, i, aa_DiaSemana, 0, 0, CInt(aa_TotAnt), aa_TerAnt, "", "", "", "", "", "", "", "", "")
                 End If
             End If
 
@@ -483,8 +485,8 @@ Public Class SalesReports3
             ' Fin de los filtros.
             AsignarParametro("DescParam", DescFiltros, True)
             ' The same azgp table feeds both the main listing and the xResumen2 sublisting.
-            EnlazarListado(azgp)
-            EnlazarSublistado("xResumen2", azgp)
+            EnlazarListado(TablaGeneral)
+            EnlazarSublistado("xResumen2", TablaGeneral)
 
         End Sub
 

@@ -259,6 +259,8 @@ Partial Class SalesReports3
     End Class
     Partial Class CashSummaryPrinter
         Inherits ParameterListing
+        Private Dt As New DsInformes.GeneralDataTable
+        Private _FacturasEnListado As Boolean
 
         Protected Overrides Sub GenerarDatos()
 

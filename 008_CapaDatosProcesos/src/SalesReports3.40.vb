@@ -118,7 +118,7 @@ Partial Public Class SalesReports3
             Dim hayDosTipos As Integer = 0
             Dim sTotalDos As Decimal
             ' Rows are taken in Fecha order, so date headings come out chronologically.
-            For Each fila In azgq.Select("", "Fecha")
+            For Each fila In Dt.Select("", "Fecha")
                 If fila.Fecha <> fechaAnt Then
                     datosEscribir = sFecha(fila.Fecha, TipoFecha.FechaCortaCalendario)
                     impresora.EscribirTexto("**" & datosEscribir & "**")
@@ -135,7 +135,7 @@ Partial Public Class SalesReports3
                 If fila.Numerico2 <> 0 Then
                     datosEscribir = sDecimal(fila.Numerico2, TipoDecimales.Cantidades, 2)
                     ' When azgr is set, the label is fixed text and is not translated.
-                    If azgr Then
+                    If _FacturasEnListado Then
                         sDato = sString("TICKETS MESAS (Incluye FM)", 22, TipoAlineado.Izquierda)
                     Else
                         sDato = sString(Traduc(6769), 22, TipoAlineado.Izquierda)
@@ -266,6 +266,9 @@ Partial Public Class SalesReports3
     ''' </summary>
     Partial Public Class CashBoxReport
         Inherits ParameterListing
+        Private TablaCajaLin As New DsInformesTres.DtCajaLinDataTable
+        Private TablaFpCaja As New DsInformesTres.FpCajaDataTable
+
         ''' <summary>
         ''' The same terminal, date and shift condition is used for the grouped query, the line
         ''' query and the sub-line query, so all three cover the same movements.
@@ -334,9 +337,9 @@ Partial Public Class SalesReports3
             ' Concept 999 is left out of the grouped listing.
             s = sCondicion & " AND Num_Concepto <> " & 999
             ' Entry and exit amounts are summed per concept and direction into azgt.
-            Ta.fillMasivo(azgt, Agr, tabla, s, "Num_Concepto", False, True, Agr2)
+            Ta.fillMasivo(TablaCajaLin, Agr, tabla, s, "Num_Concepto", False, True, Agr2)
 
-            For Each FilaDSubF In azgt.Select
+            For Each FilaDSubF In TablaCajaLin.Select
 
                 If FilaDSubF.Num_Concepto = 103 Then
                     FilaDSubF.Descripcion = Traduc(14388)
@@ -475,7 +478,7 @@ Partial Public Class SalesReports3
 
                 ImpF = rF.Importe
                 ' Los anulados se descuentan
-                If azgu(rF.Terminal, rF.Fecha, rF.Linea) = 108 Then
+                If ObtenerNumConcepto(rF.Terminal, rF.Fecha, rF.Linea) = 108 Then
                     ImpF = -ImpF
                 End If
 
@@ -493,13 +496,13 @@ Partial Public Class SalesReports3
                 If ArrayFp(f) > 0 Then
                     ' One summary row is added per payment method, keyed by its number and
                     ' carrying the movement count and net amount.
-                    azgs.alvk(CDec(f), zSQL.FechaMinima, ArrayContFp(f), ArrayImpFp(f), 0D, 0, 0, 9, ArrayNomFp(f), " ", " ", 0D)
+                    TablaFpCaja.alvk(CDec(f), zSQL.FechaMinima, ArrayContFp(f), ArrayImpFp(f), 0D, 0, 0, 9, ArrayNomFp(f), " ", " ", 0D)
                 End If
             Next
             ' The grouped concepts feed the main listing and the payment method summary feeds the
             ' "xResumenFP" sublisting.
-            EnlazarListado(azgt)
-            EnlazarSublistado("xResumenFP", azgs)
+            EnlazarListado(TablaCajaLin)
+            EnlazarSublistado("xResumenFP", TablaFpCaja)
 
         End Sub
     End Class

@@ -436,7 +436,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            If Me.MostrarHora Then
+            If Me.MostrarHoraImpresion Then
 
                 Print.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
@@ -552,7 +552,7 @@ Partial Public Class SalesReports3
             Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5988), vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Print.EscribirTexto(Texto)
 
-            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & Me.FechaImpresion, vt.Ancho, zFormatStr.TipoAlineado.Centro)
+            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & Me.NombreImpuesto, vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Print.EscribirTexto(Texto)
 
             Print.EscribirTexto(" ")

@@ -473,7 +473,7 @@ Public Class SalesReports3
                 zmpte = oCaja_SubLinea.Importe
 
                 'Capturamos la linea que le corresponde...
-                Dim xNumLinea As Decimal = azhs(oCaja_SubLinea.Terminal, oCaja_SubLinea.Fecha, oCaja_SubLinea.Linea)
+                Dim xNumLinea As Decimal = ObtenerNumConcepto(oCaja_SubLinea.Terminal, oCaja_SubLinea.Fecha, oCaja_SubLinea.Linea)
                 ' Sub-lines whose linked line lookup returns 108 are added with their sign
                 ' reversed.
                 If xNumLinea = 108 Then

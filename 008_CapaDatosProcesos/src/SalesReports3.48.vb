@@ -88,7 +88,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            If Me.aaya Then
+            If Me.MostrarHoraImpresion Then
                 impresion.EscribirTexto(Traduc(5896) & System.DateTime.Now.ToLongTimeString)
             End If
 
@@ -104,7 +104,7 @@ Partial Public Class SalesReports3
             Dim iAnchoCantidad As Integer = vt.Ancho - 18
 
             Dim sTextoProducto As String
-            If Me.aayd = 1 Then
+            If Me.CodigoODescripcion = 1 Then
                 sTextoProducto = Traduc(3428)
             Else
                 sTextoProducto = Traduc(5985)
@@ -170,8 +170,8 @@ Partial Public Class SalesReports3
 
                 ' Setting 1 prints the numeric code (Numerico3) and setting 2 prints the text
                 ' (Cadena1), both in the first column.
-                If Me.aayd = 1 Then sString1 = sDecimal(moRow.Numerico3, TipoDecimales.Entero, 0, True, False, iAnchoCantidad, TipoAlineado.Izquierda)
-                If Me.aayd = 2 Then sString1 = sString(moRow.Cadena1, iAnchoCantidad, TipoAlineado.Izquierda)
+                If Me.CodigoODescripcion = 1 Then sString1 = sDecimal(moRow.Numerico3, TipoDecimales.Entero, 0, True, False, iAnchoCantidad, TipoAlineado.Izquierda)
+                If Me.CodigoODescripcion = 2 Then sString1 = sString(moRow.Cadena1, iAnchoCantidad, TipoAlineado.Izquierda)
 
                 sString2 = sDecimal(moRow.Numerico1, TipoDecimales.Decimales3, 3, True, False, 8, TipoAlineado.Derecha)
                 sString3 = sDecimal(moRow.Numerico2, TipoDecimales.Decimales2, 2, True, False, 8, TipoAlineado.Derecha)
@@ -222,7 +222,7 @@ Partial Public Class SalesReports3
             impresion.EscribirTexto(sString1)
             sString1 = sString(Traduc(5988), vt.Ancho, TipoAlineado.Centro)
             impresion.EscribirTexto(sString1)
-            sString1 = sString(Traduc(5989) & Me.aayk, vt.Ancho, TipoAlineado.Centro)
+            sString1 = sString(Traduc(5989) & Me.NombreImpuesto, vt.Ancho, TipoAlineado.Centro)
             impresion.EscribirTexto(sString1)
 
             impresion.EscribirTexto(" ")

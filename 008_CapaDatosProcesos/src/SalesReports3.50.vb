@@ -8,6 +8,8 @@ Partial Public Class SalesReports3
 
     Partial Public Class CancellationListing
         Inherits ParameterListing
+        Private TablaAnulaciones As New DsAnulacionesAuxiliares.Anulaciones_AuxiliaresDataTable
+
 
         ''' <summary>
         ''' Prints the void listing as plain text. It has an optional company header, the filter
@@ -230,6 +232,11 @@ Partial Public Class SalesReports3
 
     Partial Public Class SalesListingPrinter2
         Inherits ParameterListing
+        Private _TablaCabeceras As New DsInformesPuente.DtDocCabe1DataTable
+        Private _NewTablaGlobalIva As New DsInformes.IvaDataTable
+        Private _NewTablaGlobalFp As New DsInformes.FpDataTable
+        Private m_Serie As String = ""
+
 
         ''' <summary>
         ''' Builds the document list for one series and date range, plus per-terminal VAT and

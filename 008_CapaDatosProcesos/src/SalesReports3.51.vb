@@ -94,7 +94,7 @@ Partial Public Class SalesReports3
             ' Only a change from the previous row starts a new terminal, so dtDocumentos must
             ' arrive grouped by terminal; if a terminal appears in two separate runs, it lands in
             ' term() twice and its block prints twice.
-            For Each fila In dtDocumentos
+            For Each fila In _TablaCabeceras
 
 
                 If fila.Terminal <> Terminal_Ant Then
@@ -130,9 +130,9 @@ Partial Public Class SalesReports3
                 imp.EscribirTexto(Traducs.Traducs.Traduc(6511) & " : " & CDate(Parametro("FechaInicial")))
                 imp.EscribirTexto(Traducs.Traducs.Traduc(5890) & "   : " & CDate(Parametro("FechaFinal")))
                 imp.EscribirTexto(Traducs.Traducs.Traduc(5891) & Parametro("Turno").ToString)
-                imp.EscribirTexto("SERIE : " & sSerie)
+                imp.EscribirTexto("SERIE : " & m_Serie)
 
-                cadSerie = FiscalRegistry.GetAliasSerie(sSerie)
+                cadSerie = FiscalRegistry.GetAliasSerie(m_Serie)
 
                 imp.EscribirTexto(cadSerie)
 
@@ -162,7 +162,7 @@ Partial Public Class SalesReports3
 
                 imp.EscribirTexto(Variables.Ralla)
 
-                For Each fila In dtDocumentos
+                For Each fila In _TablaCabeceras
 
                     If fila.Terminal = term(row) Then
 
@@ -212,7 +212,7 @@ Partial Public Class SalesReports3
                 imp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) &
                                   "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
 
-                For Each filaIva In dtIva
+                For Each filaIva In _NewTablaGlobalIva
 
                     If filaIva.Terminal = term(row) Then
                         cadena = sDecimal(filaIva.Numerico1, TipoDecimales.CincoDecSinTerminados, 2, True, False, 5, TipoAlineado.Izquierda)
@@ -239,7 +239,7 @@ Partial Public Class SalesReports3
                 Dim Nume1 As Decimal = 0
                 Dim Numero2 As Decimal = 0
 
-                For Each filaFp In dtFP
+                For Each filaFp In _NewTablaGlobalFp
 
                     If filaFp.Terminal = term(row) Then
                         cadena = sDecimal(filaFp.Numerico1, TipoDecimales.sinDecimales, 0, True, False, 2, TipoAlineado.Izquierda)
@@ -286,6 +286,11 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class CashCountDataLoader
         Inherits ParameterListing
+        Private dtCaja As New DsInformes.General1DataTable
+        Private dtDesgloseCaja As New DsInformes.FpDataTable
+        Private dtArqueo As New DsInformes.IvaDataTable
+        Private dtDescuadre As New DsInformes.DeparPlusDataTable
+
 
         Protected Overrides Sub GenerarDatos()
 

@@ -402,7 +402,7 @@ Partial Public Class SalesReports3
             Dim aSerie As String = FiscalRegistry.GetSerieDescription(Me.SelectedSerie)
             impresion.EscribirTexto(aSerie)
 
-            If Me.ShowPrintTime Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
+            If Me.MostrarHoraImpresion Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             Dim numTerm As Integer = 0
             If breq Then
                 ' The terminal number is printed only when HayQueNumerar is set.

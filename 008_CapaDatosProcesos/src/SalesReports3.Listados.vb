@@ -5,6 +5,10 @@ Partial Public Class SalesReports3
     ''' the main table and the breakdown, count and discrepancy subreports.
     ''' </summary>
     Partial Public Class CashCountReport : Inherits ParameterListing
+        Private TablaCierreTurno As New DsInformes.General1DataTable
+        Private TablaDesgloseCaja As New DsInformes.FpDataTable
+        Private TablaArqueo As New DsInformes.IvaDataTable
+        Private TablaDescuadre As New DsInformes.DeparPlusDataTable
 
 #Region "Listados"
         'Cierre de turno

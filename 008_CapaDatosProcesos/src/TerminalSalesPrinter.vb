@@ -4,6 +4,7 @@ Partial Public Class SalesReports3
 
     Partial Public Class TerminalSalesPrinter
         Inherits ParameterListing
+        Private vistaDeparPlus As New DsInformes.DeparPlusDataTable
 
 #Region "Datos"
 
@@ -179,15 +180,15 @@ Partial Public Class SalesReports3
                     ' Orden numbers report rows in the order they are created and runs on across
                     ' all sections, so it is never reset.
                     Orden += 1
-                    Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                    vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                 End If
                 If APer <> 0 Then
                     Orden += 1
-                    Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                    vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                 End If
                 If AVen <> 0 Then
                     Orden += 1
-                    Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                    vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                 End If
                 ' The six totals are shared by every PLU and every section. They must be cleared
                 ' after each PLU, or one product's figures carry into the next.
@@ -341,7 +342,7 @@ Partial Public Class SalesReports3
                     ' for the same PLU from plain lines. Equal PLU numbers from different sections
                     ' (lines, menus, fast food, treatments, supplements, packs) also share one row
                     ' and keep the description of the section that created it first.
-                    RLista = Tax.Select("Numerico3 = " & VPlus(x) & " AND NumericoInt1 = 3")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(x) & " AND NumericoInt1 = 3")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AInv
@@ -350,7 +351,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(x), 3, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(x), 3, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -359,7 +360,7 @@ Partial Public Class SalesReports3
                 If APer <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(x) & " AND NumericoInt1 = 2")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(x) & " AND NumericoInt1 = 2")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += APer
@@ -368,7 +369,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(x), 2, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(x), 2, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -377,7 +378,7 @@ Partial Public Class SalesReports3
                 If AVen <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(x) & " AND NumericoInt1 = 1")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(x) & " AND NumericoInt1 = 1")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AVen
@@ -386,7 +387,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(x), 1, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(x), 1, 0, 0, VDePlus(x), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -449,7 +450,7 @@ Partial Public Class SalesReports3
                 If AInv <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AInv
@@ -458,7 +459,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -467,7 +468,7 @@ Partial Public Class SalesReports3
                 If APer <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += APer
@@ -476,7 +477,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -485,7 +486,7 @@ Partial Public Class SalesReports3
                 If AVen <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AVen
@@ -494,7 +495,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -556,7 +557,7 @@ Partial Public Class SalesReports3
                 If AInv <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AInv
@@ -565,7 +566,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -574,7 +575,7 @@ Partial Public Class SalesReports3
                 If APer <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += APer
@@ -583,7 +584,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -592,7 +593,7 @@ Partial Public Class SalesReports3
                 If AVen <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AVen
@@ -601,7 +602,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -662,7 +663,7 @@ Partial Public Class SalesReports3
                 If AInv <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AInv
@@ -671,7 +672,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -680,7 +681,7 @@ Partial Public Class SalesReports3
                 If APer <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += APer
@@ -689,7 +690,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -698,7 +699,7 @@ Partial Public Class SalesReports3
                 If AVen <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AVen
@@ -707,7 +708,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -768,7 +769,7 @@ Partial Public Class SalesReports3
                 If AInv <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AInv
@@ -777,7 +778,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -786,7 +787,7 @@ Partial Public Class SalesReports3
                 If APer <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += APer
@@ -795,7 +796,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -804,7 +805,7 @@ Partial Public Class SalesReports3
                 If AVen <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AVen
@@ -813,7 +814,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -874,7 +875,7 @@ Partial Public Class SalesReports3
                 If AInv <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 3")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AInv
@@ -883,7 +884,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AInv, ImInv, VPlus(X), 3, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(2894), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -892,7 +893,7 @@ Partial Public Class SalesReports3
                 If APer <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 2")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += APer
@@ -901,7 +902,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), APer, ImPer, VPlus(X), 2, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(1275), "", 0)
                     End If
                 End If
                 encontrado = False
@@ -910,7 +911,7 @@ Partial Public Class SalesReports3
                 If AVen <> 0 Then
                     Dim RLista() As DataRow
                     Dim RDePlus As DsInformes.DeparPlusRow
-                    RLista = Tax.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
+                    RLista = vistaDeparPlus.Select("Numerico3 = " & VPlus(X) & " AND NumericoInt1 = 1")
                     For i3 As Integer = 0 To RLista.Length - 1
                         RDePlus = RLista(i3)
                         RDePlus.Numerico1 += AVen
@@ -919,7 +920,7 @@ Partial Public Class SalesReports3
                     Next
                     If encontrado = False Then
                         Orden += 1
-                        Tax.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
+                        vistaDeparPlus.ParaMasInv(Orden, zSQL.FechaMinima(), AVen, ImVen, VPlus(X), 1, 0, 0, VDePlus(X), Traducs.Traducs.Traduc(12150), "", 0)
                     End If
                 End If
                 AInv = 0
@@ -932,7 +933,7 @@ Partial Public Class SalesReports3
 
             ' Bound only after all sections, because the later sections add to rows created
             ' earlier.
-            EnlazarListado(Tax)
+            EnlazarListado(vistaDeparPlus)
 
         End Sub
 

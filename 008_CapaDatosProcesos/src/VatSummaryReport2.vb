@@ -22,7 +22,7 @@ Partial Public Class SalesReports3
             Dim OpcionLeerRef As PrintMode = CType(ParametroSQL("LeerDocumentosPorFecha"), PrintMode)
             Dim CampoRef As String
             ' The same field drives the filter, the day list and the per-day Select.
-            If OpcionLeerRef = PrintMode.MesPresente Then
+            If OpcionLeerRef = PrintMode.Normal Then
                 CampoRef = "Fecha"
             Else
                 CampoRef = "Fecha_Sistema"
@@ -114,7 +114,7 @@ Partial Public Class SalesReports3
             ' Builds VectorFechas in row order. Only consecutive repeats are merged, and the rows
             ' were loaded ordered by Fecha, Numero. With no rows, ContadorDias stays -1 and the
             ' day loop below never runs.
-            If OpcionLeerRef = PrintMode.MesPresente Then
+            If OpcionLeerRef = PrintMode.Normal Then
                 For Each Fila In DsTrabajo
                     If Fila.Fecha <> UltimoDia Then
                         UltimoDia = Fila.Fecha
