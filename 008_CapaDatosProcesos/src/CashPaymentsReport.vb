@@ -252,6 +252,17 @@ Partial Public Class SalesReports
             EnlazarListado(dtFP_Efectivo)
         End Sub
 
+        ''' <summary>
+        ''' The SII configuration of a profile, which names its filer; Nothing when the profile has
+        ''' none.
+        ''' </summary>
+        Private Function ObtenerPresentador(ByVal Perfil As Decimal) As CapaDatos.DsSII_Config.SII_ConfigRow
+            Dim dtConfig As New CapaDatos.DsSII_Config.SII_ConfigDataTable
+            Ta.FillConParametros(dtConfig, "*", "SII_Config", "Perfil = @Perfil", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Perfil", Perfil)})
+            If dtConfig.Rows.Count = 0 Then Return Nothing
+            Return dtConfig(0)
+        End Function
+
     End Class
 
 End Class

@@ -4,6 +4,11 @@ Partial Public Class SalesReports3
     ''' <summary> SPOO_VentasTGresumen </summary>
     Partial Public Class DailySummaryReport
         Inherits ParameterListing
+        Private AxfSqlDs As New DsInformes.GeneralDataTable
+        Private AxfSqlDsIvas As New DsInformes.IvaDataTable
+        Private AxfSqlDsFp As New DsInformes.FpDataTable
+        Private _LHayPropina As Boolean
+        Private _Propina As Decimal
 
         ''' <summary>
         ''' Fills three datasets (one row per document type, the VAT breakdown by rate within each

@@ -65,7 +65,7 @@ Partial Public Class SalesReports3
             ' Sorting by Terminal means each distinct value starts one new run, so term ends up
             ' holding the distinct terminals in ascending order. Example: rows 3,1,3,2 give term =
             ' {1,2,3} and n = 2.
-            For Each R2 In azde.Select("", "Terminal")
+            For Each R2 In dtDocIva.Select("", "Terminal")
                 If R2.Terminal <> t Then
                     t = R2.Terminal
                     n += 1
@@ -126,7 +126,7 @@ Partial Public Class SalesReports3
                 Dim ImprimirFecha As Boolean = False
 
                 ' Only this terminal's rows, with no sort order given.
-                For Each R In azde.Select("Terminal = " & term(y))
+                For Each R In dtDocIva.Select("Terminal = " & term(y))
                     ' A change of Fecha flushes the day accumulated so far before this row is
                     ' added. Rows with the same Fecha must arrive together, because a date that
                     ' reappears later prints as a second day block.
@@ -314,7 +314,7 @@ Partial Public Class SalesReports3
                 Dim R3 As DsInformes.IvaRow
                 ' Per-rate summary for this terminal, ordered by rate (Numerico1). The rate is
                 ' rounded to 2 decimals. Total is Numerico2 + Numerico3.
-                For Each R3 In azdf.Select("Terminal = " & term(y), "Numerico1")
+                For Each R3 In dtResumenIva.Select("Terminal = " & term(y), "Numerico1")
                     Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Redondeo, 2, True, False, 5, _
                     CapaUtil.zFormatStr.TipoAlineado.IzqSinRelleno)
                     Base = zFormatStr.sDecimal(R3.Numerico2, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)
@@ -335,7 +335,7 @@ Partial Public Class SalesReports3
                 m_clsImpresionGeneral.EscribirTexto(" ")
                 m_clsImpresionGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     " & "TOTAL")
 
-                For Each R3 As DsInformes.IvaRow In azdg.Select()
+                For Each R3 As DsInformes.IvaRow In dtResumenIvaClienteTotal.Select()
                     Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Redondeo, 2, True, False, 5, _
                     CapaUtil.zFormatStr.TipoAlineado.IzqSinRelleno)
                     Base = zFormatStr.sDecimal(R3.Numerico2, zFormatStr.TipoDecimales.Dinamico, 2, True, False, 10, zFormatStr.TipoAlineado.DerechaSinRelleno)

@@ -3,6 +3,9 @@ Imports CapaUtil
 Partial Public Class SalesReports3
     Partial Public Class ListingDataProvider
         Inherits ParameterListing
+        Private TablaCabeceras As New DsInformesPuente.DtDocCabe1DataTable
+        Private TablaResumenIva As New DsInformes.IvaDataTable
+        Private TablaResumenFp As New DsInformes.FpDataTable
 
         ''' <summary>
         ''' Loads sales invoices (Tipo = 6) for the chosen terminals, dates and shift, and records

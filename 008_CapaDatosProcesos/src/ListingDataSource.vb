@@ -5,6 +5,9 @@ Partial Public Class SalesReports3
 
     Partial Public Class ListingDataSource
         Inherits ParameterListing
+        Private TablaCabeceras As New DsInformesPuente.DtDocCabe1DataTable
+        Private TablaResumenIva As New DsInformes.IvaDataTable
+        Private TablaResumenFp As New DsInformes.FpDataTable
 
 
         ''' <summary>
@@ -91,7 +94,7 @@ Partial Public Class SalesReports3
             ' Builds the list of distinct terminals by watching for a change in Terminal. This
             ' gives one entry per terminal only because the loader orders the rows by Terminal.
             ' TerminalActual starts at -1, so the first row always opens an entry.
-            For Each DtLinea In DtDocumentos
+            For Each DtLinea In TablaCabeceras
 
                 If DtLinea.Terminal <> TerminalActual Then
                     TerminalActual = DtLinea.Terminal
@@ -131,7 +134,7 @@ Partial Public Class SalesReports3
                 CodTerminal = TerminalMaintenanceValidator.TerminalCodigo(ArrayTerm(IndiceTerm))
 
                 zClsImp.EscribirTexto(CodTerminal)
-                If Comprobar_Fiscal Then
+                If MostrarHoraImpresion Then
                     zClsImp.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString) 'Hora
                 End If
 
@@ -147,7 +150,7 @@ Partial Public Class SalesReports3
                 zClsImp.EscribirTexto(Texto)
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
 
-                For Each DtLinea In DtDocumentos
+                For Each DtLinea In TablaCabeceras
                     If DtLinea.Terminal = ArrayTerm(IndiceTerm) Then
 
                         'Ponemos Cabecera Fecha
@@ -223,7 +226,7 @@ Partial Public Class SalesReports3
 
                 ' Summary rows carry the terminal they were built for, so each section shows only
                 ' its own rates.
-                For Each DtlTipoIva As DsInformes.IvaRow In DtResumenIva
+                For Each DtlTipoIva As DsInformes.IvaRow In TablaResumenIva
                     If DtlTipoIva.Terminal = ArrayTerm(IndiceTerm) Then
                         sBase = zFormatStr.sDecimal(DtlTipoIva.Numerico1, zFormatStr.TipoDecimales.Decimal5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                         sIVA = zFormatStr.sDecimal(DtlTipoIva.Numerico2, zFormatStr.TipoDecimales.Decimal6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
@@ -245,7 +248,7 @@ Partial Public Class SalesReports3
                 dTotBase = 0
                 dTotIVA = 0
 
-                For Each TotalPago As DsInformes.FpRow In DtResumenFp
+                For Each TotalPago As DsInformes.FpRow In TablaResumenFp
                     If TotalPago.Terminal = ArrayTerm(IndiceTerm) Then
                         sBase = zFormatStr.sDecimal(TotalPago.Numerico1, zFormatStr.TipoDecimales.Decimal0, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         sIVA = zFormatStr.sString(TotalPago.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
@@ -286,6 +289,9 @@ Partial Public Class SalesReports3
 
     Partial Public Class ListingDataLoader
         Inherits ParameterListing
+        Private DtDocumentos As New DsInformesPuente.DtDocCabe1DataTable
+        Private DtResumenIva As New DsInformes.IvaDataTable
+        Private DtResumenFp As New DsInformes.FpDataTable
 
         ''' <summary>
         ''' Loads the documents for the selected terminals and period. It fills each document's

@@ -17,6 +17,7 @@ Partial Public Class ParameterListing
     Public Shared MostrarHoraImpresion As Boolean
     Public Shared CodigoODescripcion As Decimal = 1     ' 1 lists codes, 2 descriptions
     Public Shared ModoImpresion As PrintMode
+    Public Shared CierreCentralizado As Boolean         ' a centralized closing of several terminals
     Public Shared NombreImpuesto As String = ""
     Public Shared AbreviaturaImpuesto As String = ""
 
@@ -40,6 +41,7 @@ Partial Public Class ParameterListing
         End Using
 
         ModoImpresion = Modo
+        ParameterListing.CierreCentralizado = CierreCentralizado
         Dim PorTerminal As Boolean = Terminales.Rows.Count > 0
         If Generales.Rows.Count > 0 Then
             Dim General As CapaDatos.DsParamGenerales.ParamGeneralesRow = Generales(0)

@@ -5,6 +5,10 @@ Imports CapaDatos.DsCaja
 Partial Public Class SalesReports
     Partial Public Class CashRegisterReport
         Inherits ParameterListing
+        Private DtInfGeneral As New DsInformes.GeneralDataTable
+        Private DtIVADinamico As New DsInformes.IvaDataTable
+        Private INum As Integer
+        Private VIva As Integer
 
         '----------------------------------------------------------------------------
         ' Graba los datos para IVA. Emite Total Global
@@ -197,6 +201,7 @@ Partial Public Class SalesReports
 
     Partial Public Class CashByPaymentReport
         Inherits ParameterListing
+        Private DtInfTel As New DsInformes.FpDataTable
 
         '----------------------------------------------------------------------------
         ' Grabamos Totales por Formas de Pago

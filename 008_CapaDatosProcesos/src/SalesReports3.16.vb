@@ -7,6 +7,9 @@ Partial Public Class SalesReports3
 #Region " DocumentosIvaPorTasaYTerminal"
 
     Partial Public Class IvaByTerminalListing : Inherits ParameterListing
+        Private dtDocIva As New DsInformesPuente.DtDocIvaDataTable
+        Private dtResumenIva As New DsInformes.IvaDataTable
+        Private dtResumenIvaClienteTotal As New DsInformes.IvaDataTable
 
         Protected Overrides Sub GenerarDatos()
 

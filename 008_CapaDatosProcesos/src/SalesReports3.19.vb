@@ -64,7 +64,7 @@ Partial Public Class SalesReports3
             ' Rows sorted by terminal give a list of distinct terminals. TerminalActual starts at
             ' -1 so the first row always counts as new. Items ends as the last index, or stays -1
             ' when there are no rows, in which case no section prints.
-            For Each xRs In azdk.Select("", "Terminal")
+            For Each xRs In DtDocIvaFac.Select("", "Terminal")
                 If xRs.Terminal <> TerminalActual Then
                     TerminalActual = xRs.Terminal
                     Items = Items + 1
@@ -119,7 +119,7 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
                 Dim v As Boolean = False
 
-                For Each xRs In azdk.Select("Terminal = " & Terminales(Idx))
+                For Each xRs In DtDocIvaFac.Select("Terminal = " & Terminales(Idx))
                     ' When the date changes between consecutive rows, the previous day's buckets
                     ' are printed and cleared. Days are found only by adjacency, so the rows of
                     ' one date must come together in this selection, or that day prints more than
@@ -323,7 +323,7 @@ Partial Public Class SalesReports3
 
                 ' Per-rate summary for this terminal, ordered by Numerico1, the value shown in the
                 ' % column.
-                For Each rTotFam As DsInformes.IvaRow In azdl.Select("Terminal = " & Terminales(Idx), "Numerico1")
+                For Each rTotFam As DsInformes.IvaRow In DtResumenIva.Select("Terminal = " & Terminales(Idx), "Numerico1")
                     Cad3 = sDecimal(rTotFam.Numerico1, zFormatStr.TipoDecimales.Comas5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cad4 = sDecimal(rTotFam.Numerico2, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
                     Cad5 = sDecimal(rTotFam.Numerico3, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
@@ -343,7 +343,7 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & NombreImpuesto, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 xImpresoraGeneral.EscribirTexto(" ")
                 xImpresoraGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     TOTAL")
-                For Each rTotal As DsInformes.IvaRow In azdm.Select
+                For Each rTotal As DsInformes.IvaRow In DtResumenIva_Total.Select
                     Cad3 = sDecimal(rTotal.Numerico1, zFormatStr.TipoDecimales.Comas5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cad4 = sDecimal(rTotal.Numerico2, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)
                     Cad5 = sDecimal(rTotal.Numerico3, zFormatStr.TipoDecimales.Comas6, 2, True, TamanoCampo:=10)

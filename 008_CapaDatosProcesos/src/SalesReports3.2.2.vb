@@ -7,6 +7,7 @@ Partial Public Class SalesReports3
     Partial Public Class DepartmentPlusReport2
 
         Inherits ParameterListing
+        Private ReportDataTable As New DsInformes.GeneralDataTable
 
         ''' <summary>
         ''' Writes the whole ticket, not only a heading: company block, filters, lines grouped by

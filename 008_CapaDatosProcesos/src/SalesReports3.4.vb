@@ -72,7 +72,7 @@ Partial Public Class SalesReports3
             ' TablaDocumentos ordered by terminal. An unordered table would list the same terminal
             ' more than once. Starting at -1 makes the first row always open a new entry. With no
             ' rows the count stays -1, so no terminal page is printed, only the closing line.
-            For Each Dt In Me.TablaDocumentos
+            For Each Dt In Me.TablaCabeceras
                 If Dt.Terminal <> Terminal_Anterior Then
                     Terminal_Anterior = Dt.Terminal
                     Contador_Terminales = Contador_Terminales + 1
@@ -126,7 +126,7 @@ Partial Public Class SalesReports3
                 Img.EscribirTexto(Traduc(5032) & "                " & Traduc(4068) & "   " & NombreImpuesto & "     " & Traduc(3777) & " R " & Traduc(4189))
                 Img.EscribirTexto(Vt.Ralla)
                 ' Las Cabe1 ya nos vienen ordenadas por terminal, fecha y numero
-                For Each Dt In Me.TablaDocumentos
+                For Each Dt In Me.TablaCabeceras
                     If Dt.Terminal = Array_Terminal(iterminal) Then
 
                         ' Escribimos la fecha
@@ -177,7 +177,7 @@ Partial Public Class SalesReports3
                 Nombre_Terminal = "% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto
                 Img.EscribirTexto(Nombre_Terminal)
 
-                For Each DtIva In Me.TablaIva
+                For Each DtIva In Me.TablaResumenIva
                     If DtIva.Terminal = Array_Terminal(iterminal) Then
                         Num_Documento = zFormatStr.sDecimal(DtIva.Numerico1, 5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                         Base = zFormatStr.sDecimal(DtIva.Numerico2, 6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
@@ -200,7 +200,7 @@ Partial Public Class SalesReports3
                 Dim ImpFp As Decimal
                 NFp = 0
                 ImpFp = 0
-                For Each DtFp In Me.TablaFp
+                For Each DtFp In Me.TablaResumenFp
                     If DtFp.Terminal = Array_Terminal(iterminal) Then
                         Numerador = zFormatStr.sDecimal(DtFp.Numerico1, 0, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         Num_Documento = zFormatStr.sString(DtFp.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)

@@ -9,6 +9,10 @@ Public Class SalesReports3
     ''' </summary>
     Partial Public Class CashLinesReport
         Inherits ParameterListing
+        Private DsInf1 As New DsInformes.GeneralDataTable
+        Private DsIVA As New DsInformes.IvaDataTable
+        Private DsCajaLineas As New CapaDatos.DsCaja.Caja_LineasDataTable
+        Private DsInf3 As New DsInformes.FpDataTable
 
         ''' <summary>
         ''' Fills azhr with one total row per document type, azho with the VAT rates of each type,
@@ -152,7 +156,7 @@ Public Class SalesReports3
                         ' DescTerminal still belong to the previous type. One row is written per
                         ' type even when the group spans several terminals, and it carries the
                         ' description from the group's last row.
-                        azhr.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
+                        DsInf1.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
                         0, 0, 0, 0, 0, 0, 0, 0, xTipoDoc, 0, 0, 0, 0, "", "", DescTerminal, "", "",
                         "", "", "", "", "")
                         xBase = 0
@@ -162,7 +166,7 @@ Public Class SalesReports3
                         For zNum = 0 To 99
                             If zBase(zNum) <> 0 Then
                                 xRegistroIva = xRegistroIva + 1
-                                azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
+                                DsIVA.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
                             End If
                         Next zNum
                         ' Clearing every slot keeps rates and amounts from carrying into the next
@@ -282,7 +286,7 @@ Public Class SalesReports3
             ' ----- Impresion del Resumen Diario -----
             If xTipoDoc > 0 Then
                 xRegistro = xRegistro + 1
-                azhr.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
+                DsInf1.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
                 0, 0, 0, 0, 0, 0, 0, 0, xTipoDoc, 0, 0, 0, 0, "", "", DescTerminal, "", "",
                 "", "", "", "", "")
                 xBase = 0
@@ -290,7 +294,7 @@ Public Class SalesReports3
                 For zNum = 0 To 99
                     If zBase(zNum) <> 0 Then
                         xRegistroIva = xRegistroIva + 1
-                        azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
+                        DsIVA.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
                     End If
                 Next zNum
                 For xRegIva = 0 To 99
@@ -366,7 +370,7 @@ Public Class SalesReports3
             ' sub-report.
             xWhereCajaLineas = xWhere & " AND Num_Concepto <> " & 999
 
-            Ta.FillMasivo(azhq, "*", "Caja_Lineas", xWhereCajaLineas, "Terminal,FormaPago", False, True, "")
+            Ta.FillMasivo(DsCajaLineas, "*", "Caja_Lineas", xWhereCajaLineas, "Terminal,FormaPago", False, True, "")
 
             'Seleccionamos líneas con concepto <= 101 o 106
             Dim xCaja_Lineas As New DsCaja.Caja_LineasDataTable
@@ -390,7 +394,7 @@ Public Class SalesReports3
                 For xRecorreFp = 1 To 99
                     If zImporte(xRecorreFp) > 0 Then
                         xRegistroFp = xRegistroFp + 1
-                        azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                        DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                            zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                     End If
                 Next xRecorreFp
@@ -435,7 +439,7 @@ Public Class SalesReports3
             For xRecorreFp = 1 To 99
                 If zImporte(xRecorreFp) > 0 Then
                     xRegistroFp = xRegistroFp + 1
-                    azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                    DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                       zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                 End If
             Next xRecorreFp
@@ -459,7 +463,7 @@ Public Class SalesReports3
                 For xRecorreFp = 1 To 99
                     If zImporte(xRecorreFp) > 0 Then
                         xRegistroFp = xRegistroFp + 1
-                        azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                        DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                            zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                     End If
                 Next xRecorreFp
@@ -489,7 +493,7 @@ Public Class SalesReports3
             For xRecorreFp = 1 To 99
                 If zImporte(xRecorreFp) > 0 Then
                     xRegistroFp = xRegistroFp + 1
-                    azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                    DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                       zImporte(xRecorreFp), 0, 0, 9, zDescr(xRecorreFp), " ", " ", 0)
                 End If
             Next xRecorreFp
@@ -508,10 +512,10 @@ Public Class SalesReports3
 
             ' Binding comes last, after every table is filled. The sub-report names must match the
             ' ones in the report definition.
-            Me.EnlazarListado(azhr)
-            Me.EnlazarSublistado("xIvas", azho)
-            Me.EnlazarSublistado("xResumenCaja", azhq)
-            Me.EnlazarSublistado("xResumenFP", azhp)
+            Me.EnlazarListado(DsInf1)
+            Me.EnlazarSublistado("xIvas", DsIVA)
+            Me.EnlazarSublistado("xResumenCaja", DsCajaLineas)
+            Me.EnlazarSublistado("xResumenFP", DsInf3)
         End Sub
 
     End Class

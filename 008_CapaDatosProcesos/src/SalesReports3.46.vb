@@ -235,6 +235,7 @@ Public Class SalesReports3
     ''' </summary>
     Public Class TableTransferReport
         Inherits ParameterListing
+        Private DsTraspasosMesas As New DsHistoricoTraspasosMesas.HistoricoTraspasosMesasDataTable
 
         ''' <summary>
         ''' Prints the header, then one line per transfer with a subtotal each time the date

@@ -5,6 +5,7 @@ Partial Public Class SalesReports3
 
 	Partial Public Class TransferHistoryReport
 		Inherits ParameterListing
+		Private dsHistoricoTraspasosMesas As New CapaDatos.DsHistoricoTraspasosMesas
 
 		''' <summary>
 		''' Imprimir el Informe de en un arhivo de texto o Directamente en la Impresora

@@ -14,6 +14,8 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DepartmentPlusReport4
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
+
         ''' <summary>
         ''' Writes, in order: the header, the grouped rows, the grand totals and the closing lines.
         ''' Every line is written through impresion.
@@ -128,7 +130,7 @@ Partial Public Class SalesReports3
 
             ' Grouping depends on this sort. Rows arrive grouped by department (Numerico5), with
             ' the largest quantity (Numerico1) first within each department.
-            For Each moRow In azil.Select("", "Numerico5,Numerico1 DESC")
+            For Each moRow In TablaGeneral.Select("", "Numerico5,Numerico1 DESC")
 
                 ' First row: print the heading of its department.
                 If iGrupoProd = 0 Then

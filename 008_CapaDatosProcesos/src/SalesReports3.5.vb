@@ -118,7 +118,7 @@ Partial Public Class SalesReports3
             Dim Unidades As Decimal = 0
             Dim Total As Decimal = 0
             ' Rows print in NumericoInt1 order.
-            For Each dr2 As DeparPlusRow In ListingRows.Select("", "NumericoInt1")
+            For Each dr2 As DeparPlusRow In DeparPlus.Select("", "NumericoInt1")
                 StrNum1 = sString(dr2.Cadena1, alcance)
                 StrNum2 = sDecimal(dr2.Numerico1, 3, 3, True, False, 9, TipoAlineado.Derecha)
                 StrNum3 = sDecimal(dr2.Numerico2, 6, 2, True, False, 10, TipoAlineado.Derecha)
@@ -160,6 +160,7 @@ Partial Public Class SalesReports3
     End Class
 
     Partial Class DepartmentDataSource
+        Private ReportRowSource As New DsInformes.DeparPlusDataTable
 
         Inherits ParameterListing
 

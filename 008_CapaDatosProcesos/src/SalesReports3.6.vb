@@ -11,6 +11,7 @@ Partial Public Class SalesReports3
     ''' percentage of the grand total.
     ''' </summary>
     Public Class DepartmentDataLoader
+        Private DeparPlusTable As New DsInformes.DeparPlusDataTable
 
         Inherits ParameterListing
 

@@ -3,6 +3,7 @@ Imports CapaUtil
 Partial Public Class SalesReports3
     Public Class DepartmentPlusDataLoader
         Inherits ParameterListing
+        Private ReportResultTable As New DsInformes.GeneralDataTable
 
         ''' <summary>
         ''' Writes the header, then rows grouped by department with quantity, amount and a second

@@ -5,6 +5,7 @@ Partial Public Class SalesReports3
 
     Public Class DepartmentPlusReport
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub ImprimirListado(v As CapaUtil.zClsListado.VarTrabajo, cntr As PrintSettings, ini As CapaUtil.zClsImpresionGeneral)
             Dim ventasRow As CapaDatosProcesos.DsInformes.GeneralRow
@@ -123,7 +124,7 @@ Partial Public Class SalesReports3
             ' Rows are sorted by Numerico5 so each department's rows are contiguous. The control
             ' break below depends on this order, and an unsorted select would print one department
             ' several times.
-            For Each ventasRow In azcj.Select("", "Numerico5")
+            For Each ventasRow In TablaGeneral.Select("", "Numerico5")
                 ' A grupoImpreso of 0 means no department header has been printed yet, so the
                 ' first row prints one.
                 If grupoImpreso = 0 Then

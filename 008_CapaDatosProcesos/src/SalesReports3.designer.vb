@@ -49,7 +49,7 @@ Partial Public Class SalesReports3
             Dim Terminaln As Integer = -1
             Dim TerminalAnterior As Decimal = -1
             Dim Terminales() As Decimal = Nothing
-            For Each RowGrout In DtDocCabe1
+            For Each RowGrout In DtDocumentos
                 If RowGrout.Terminal <> TerminalAnterior Then
                     TerminalAnterior = RowGrout.Terminal
                     Terminaln += 1
@@ -92,7 +92,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(Vt.Ralla)
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(5032) & "                " & Traducs.Traducs.Traduc(4068) & "   " & NombreImpuesto & "     " & Traducs.Traducs.Traduc(3777) & " R " & Traducs.Traducs.Traduc(4189))
                 Imp.EscribirTexto(Vt.Ralla)
-                For Each RowGrout In DtDocCabe1
+                For Each RowGrout In DtDocumentos
                     If RowGrout.Terminal = Terminales(iteTerMin) Then
                         If RowGrout.Fecha <> FechaAnterior Then
                             Imp.EscribirTexto(Traducs.Traducs.Traduc(6068) & CStr(RowGrout.Fecha))
@@ -127,7 +127,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(" ")
                 Imp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
 
-                For Each IvaRow In DtIvas
+                For Each IvaRow In DtResumenIva
                     If IvaRow.Terminal = Terminales(iteTerMin) Then
                         Cadena = zFormatStr.sDecimal(IvaRow.Numerico1, zFormatStr.TipoDecimales.TresDecimalesFijos, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                         Accion = zFormatStr.sDecimal(IvaRow.Numerico2, zFormatStr.TipoDecimales.DosDecimalesFijos, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
@@ -146,7 +146,7 @@ Partial Public Class SalesReports3
                 Dim Importe2 As Decimal
                 Accion2 = 0
                 Importe2 = 0
-                For Each FpRow In DtFps
+                For Each FpRow In DtResumenFp
                     If FpRow.Terminal = Terminales(iteTerMin) Then
                         Cadena = zFormatStr.sDecimal(FpRow.Numerico1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         Accion = zFormatStr.sString(FpRow.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
@@ -181,6 +181,8 @@ Partial Public Class SalesReports3
     End Class
     Partial Public Class DepartmentListingWriter
         Inherits ParameterListing
+        Private DeparPlus As New DsInformes.DeparPlusDataTable
+
         Protected Overrides Sub GenerarDatos()
 
             Dim IvaIncluido As Boolean

@@ -10,6 +10,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class CashReportPrinter
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
 
         ''' <summary>
         ''' Every line is built to exactly .Ancho characters, so the column widths below must add up
@@ -135,7 +136,7 @@ Partial Public Class SalesReports3
 
                 ' Rows are printed ordered by Cadena2; the Numerico4 column is printed but not
                 ' totalled.
-                For Each iY In azcw.Select("", "Cadena2")
+                For Each iY In TablaGeneral.Select("", "Cadena2")
 
                     iCad1 = zFormatStr.sString(iY.Cadena1, lcadena, zFormatStr.TipoAlineado.Izquierda)
                     iCad2 = zFormatStr.sDecimal(iY.Numerico1, zFormatStr.TipoDecimales.DosDecimales, 3, True, False, 8, zFormatStr.TipoAlineado.Derecha)
@@ -181,6 +182,11 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class CashRegisterListing
         Inherits ParameterListing
+        Private CajaLineas As New CapaDatos.DsCaja.Caja_LineasDataTable
+        Private FormasPagoArqueo As New DsInformes.FpDataTable
+        Private IngresosBancarios As New DsInformes.DeparPlusDataTable
+        Private HayIngresosBancarios As Boolean
+        Private TotalesGeneral1 As New DsInformes.General1DataTable
 
         Protected Overrides Sub GenerarDatos()
 
@@ -188,7 +194,7 @@ Partial Public Class SalesReports3
 
             Dim s_Terminales As New CapaDatos.DsTerminales.TerminalesDataTable
 
-            azdb = False
+            HayIngresosBancarios = False
             Dim mWhere As String = ""
             Dim mWhereSubTer As String = ""
 
@@ -258,13 +264,13 @@ Partial Public Class SalesReports3
 
             iTerminales_String = mWhere & " AND Num_Concepto = " & NumeroDineroElectronico
 
-            Ta.FillMasivo(azcx, "*", "Caja_Lineas", iTerminales_String, "FormaPago", False, True, "")
+            Ta.FillMasivo(CajaLineas, "*", "Caja_Lineas", iTerminales_String, "FormaPago", False, True, "")
 
             Dim CadenaTermianl As String
 
             ' Collects each distinct terminal once, relying on the Terminal sort. CalculoE starts
             ' at 0, so terminal 0 is never collected.
-            For Each s_Caja_Lineas In azcx.Select("", "Terminal")
+            For Each s_Caja_Lineas In CajaLineas.Select("", "Terminal")
 
                 If s_Caja_Lineas.Terminal <> CalculoE Then
                     CalculoE = s_Caja_Lineas.Terminal
@@ -298,7 +304,7 @@ Partial Public Class SalesReports3
 
                 i_Terminal = 0
 
-                laux = azcx.Select("Terminal = " & iTerminales_Double(liTer))
+                laux = CajaLineas.Select("Terminal = " & iTerminales_Double(liTer))
 
                 For Each s_Caja_Lineas In laux
 
@@ -313,11 +319,11 @@ Partial Public Class SalesReports3
                     CadenaTermianl = TerminalMaintenanceValidator.akeb(iTerminales_Double(liTer))
 
                     'ahora pongo la linea del total
-                    azcz.axgm(liTer, zSQL.FechaMinima, _
+                    IngresosBancarios.axgm(liTer, zSQL.FechaMinima, _
                     iTerminales_Double(liTer), i_Terminal, 0, _
                     0, 0, 0, CadenaTermianl, "", "", 0)
 
-                    azdb = True
+                    HayIngresosBancarios = True
 
                 End If
 
@@ -325,20 +331,20 @@ Partial Public Class SalesReports3
 
             ' The same table is refilled below with the non-electronic lines, so the 999 rows must
             ' be cleared first.
-            azcx.Clear()
+            CajaLineas.Clear()
 
 
             ' mWhere now excludes concept 999, and every later use of it sees that condition.
             mWhere = mWhere & " AND Num_Concepto <> " & NumeroDineroElectronico
 
 
-            Ta.FillMasivo(azcx, "*", "Caja_Lineas", mWhere, "FormaPago", False, True, "")
+            Ta.FillMasivo(CajaLineas, "*", "Caja_Lineas", mWhere, "FormaPago", False, True, "")
 
             Dim rd_Numeraedr As Decimal
 
             ' In this mode electronic money is read from each terminal's accumulated closing and
             ' merged as one more payment method.
-            If aayj Then
+            If CierreCentralizado Then
 
                 'el dinero electrónico se busca como un método más de pago
 
@@ -371,7 +377,7 @@ Partial Public Class SalesReports3
                             ' of the chosen shift are copied through dsC.
                             If Me.ParametroSQL("Turno") = "'T'" Then
 
-                                azcx.Merge(aCajDEAcumulada.Lin(1), False)
+                                CajaLineas.Merge(aCajDEAcumulada.Lin(1), False)
 
                             Else
 
@@ -380,7 +386,7 @@ Partial Public Class SalesReports3
                                     dsC.ImportRow(laDE)
 
                                 Next
-                                azcx.Merge(dsC, False)
+                                CajaLineas.Merge(dsC, False)
 
                             End If
                         End If
@@ -408,7 +414,7 @@ Partial Public Class SalesReports3
 
 
             'busca las ventas por forma de pago
-            For Each s_Caja_Lineas In azcx.Select("", "Terminal,FormaPago")
+            For Each s_Caja_Lineas In CajaLineas.Select("", "Terminal,FormaPago")
 
                 ' Relies on the Terminal,FormaPago sort: when the terminal changes, the previous
                 ' terminal's subtotals are written, then cleared.
@@ -419,7 +425,7 @@ Partial Public Class SalesReports3
                         ' A slot is written when its code was stored, even if the net amount is
                         ' zero or negative.
                         If aArMatImp1(i) > 0 Then
-                            azcy.axfs(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
+                            FormasPagoArqueo.axfs(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
                                        0, 0, 0, aArMatImp1D(i), " ", " ", iTerminal_Ant)
                         End If
                     Next
@@ -452,7 +458,7 @@ Partial Public Class SalesReports3
             ' loop never reaches.
             For i As Int32 = 1 To 99
                 If aArMatImp1(i) > 0 Then
-                    azcy.axfs(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
+                    FormasPagoArqueo.axfs(i, zSQL.FechaMinima, aArMatImp1(i), aArMatImp2(i), 0, _
                                0, 0, 0, aArMatImp1D(i), " ", " ", iTerminal_Ant)
                 End If
             Next
@@ -508,7 +514,7 @@ Partial Public Class SalesReports3
                 Dim iFindEmpl As String
                 iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T1)
 
-                azda.axhm(secuenciaWT, _
+                TotalesGeneral1.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 1, s_Caja_Arqueo.Empleado_Cierre_T1, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -519,7 +525,7 @@ Partial Public Class SalesReports3
 
                 secuenciaWT = secuenciaWT + 1
                 iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T2)
-                azda.axhm(secuenciaWT, _
+                TotalesGeneral1.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 2, s_Caja_Arqueo.Empleado_Cierre_T2, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -531,7 +537,7 @@ Partial Public Class SalesReports3
 
                 secuenciaWT = secuenciaWT + 1
                 iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T3)
-                azda.axhm(secuenciaWT, _
+                TotalesGeneral1.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 3, s_Caja_Arqueo.Empleado_Cierre_T3, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -543,7 +549,7 @@ Partial Public Class SalesReports3
 
                 secuenciaWT = secuenciaWT + 1
                 iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T4)
-                azda.axhm(secuenciaWT, _
+                TotalesGeneral1.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 4, s_Caja_Arqueo.Empleado_Cierre_T4, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -555,7 +561,7 @@ Partial Public Class SalesReports3
 
                 secuenciaWT = secuenciaWT + 1
                 iFindEmpl = EmployeeMaintenance.CompanyNameResolver(s_Caja_Arqueo.Empleado_Cierre_T5)
-                azda.axhm(secuenciaWT, _
+                TotalesGeneral1.axhm(secuenciaWT, _
                           s_Caja_Arqueo.Fecha, _
                           s_Caja_Arqueo.Terminal, 5, s_Caja_Arqueo.Empleado_Cierre_T5, _
                           0, 0, 0, 0, 0, 0, 0, _
@@ -568,13 +574,13 @@ Partial Public Class SalesReports3
             Next
 
             ' The sub-report names must match those defined in the report layout.
-            EnlazarListado(azcx)
-            EnlazarSublistado("ResumenFp", azcy)
+            EnlazarListado(CajaLineas)
+            EnlazarSublistado("ResumenFp", FormasPagoArqueo)
 
             EnlazarSublistado("sTerminal", s_Terminales)
             EnlazarSublistado("xResumenTotal", s_Iva)
-            EnlazarSublistado("xEspecial", azcz)
-            EnlazarSublistado("xCabecera", azda)
+            EnlazarSublistado("xEspecial", IngresosBancarios)
+            EnlazarSublistado("xCabecera", TotalesGeneral1)
 
         End Sub
 

@@ -4,6 +4,9 @@ Imports CapaDatos
 Partial Public Class SalesReports3
 Partial Public Class IvaTerminalListing
     Inherits ParameterListing
+    Private DtDocIvaFac As New DsInformesPuente.DtDocIvaFacDataTable
+    Private DtResumenIva As New DsInformes.IvaDataTable
+    Private DtResumenIva_Total As New DsInformes.IvaDataTable
 
     ''' <summary>
     ''' Fills the report tables: document rows, a VAT summary per terminal and rate, grand totals
