@@ -84,7 +84,7 @@ Partial Public Class SalesReports3
             ' Sorting by Numerico3 keeps equal terminals adjacent, so comparing with the previous
             ' value adds each terminal once. With no rows Conta1 stays -1 and the terminal loop
             ' below never runs.
-            For Each Dr In azfg.Select("", "Numerico3")
+            For Each Dr In DtListado.Select("", "Numerico3")
                 If CBool(TerminalAnt = Dr.Numerico3) = False Then
                     TerminalAnt = Dr.Numerico3
                     Conta1 += 1
@@ -130,7 +130,7 @@ Partial Public Class SalesReports3
                 impresion.EscribirTexto(vars.Ralla)
 
                 'Por cada combinacion de letras
-                For Each Dr In azfg.Select("", "NumericoInt1,Numerico3,Cadena4")
+                For Each Dr In DtListado.Select("", "NumericoInt1,Numerico3,Cadena4")
                     If CBool(Dr.Numerico3 = ArrayTerminales(IT1)) = True Then
 
                         'Esto es para poner el total cuando cambiamos de serie
@@ -148,7 +148,7 @@ Partial Public Class SalesReports3
 
                                 ' The filter uses NIT, the finished series, not the series of the
                                 ' current row.
-                                For Each DrDesg As DsInformes.IvaRow In azfd.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
+                                For Each DrDesg As DsInformes.IvaRow In DtIvas.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
 
                                     sTxt = sDecimal(DrDesg.Numerico1, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
                                     sTxt2 = sDecimal(DrDesg.Numerico2, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
@@ -221,7 +221,7 @@ Partial Public Class SalesReports3
                     sTxt2 = sString("    % " & AbreviaturaImpuesto & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & NombreImpuesto, 40, TipoAlineado.Centro)
                     impresion.EscribirTexto(sTxt2)
 
-                    For Each DrDesg As DsInformes.IvaRow In azfd.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
+                    For Each DrDesg As DsInformes.IvaRow In DtIvas.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
 
                         sTxt = sDecimal(DrDesg.Numerico1, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
                         sTxt2 = sDecimal(DrDesg.Numerico2, TipoDecimales.ExistenciasGrande, 2, True, False, 12, TipoAlineado.Derecha)
@@ -241,7 +241,7 @@ Partial Public Class SalesReports3
                 impresion.EscribirTexto(Numeroserie)
 
                 impresion.EscribirTexto(vars.Ralla)
-                For Each DrL In azff.Select("Terminal = " & ArrayTerminales(IT1))
+                For Each DrL In DtResumenCaja.Select("Terminal = " & ArrayTerminales(IT1))
 
                     nTotF = nTotF + DrL.Importe_Entrada
                     nTotS = nTotS + DrL.Importe_Salida
@@ -284,7 +284,7 @@ Partial Public Class SalesReports3
                 Dim ListDescr(99) As String
                 Dim ListTotal(99) As Decimal
 
-                For Each DrFp In azfe.Select("Terminal = " & ArrayTerminales(IT1), "Numerico3")
+                For Each DrFp In DtResumenFP.Select("Terminal = " & ArrayTerminales(IT1), "Numerico3")
                     'Cargo en mis matrices
                     ListCan(Convert.ToInt32(DrFp.Numerico3)) = DrFp.Numerico3
                     ListCantid(Convert.ToInt32(DrFp.Numerico3)) += DrFp.Numerico1
@@ -334,6 +334,9 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DeliveryDataLoader
         Inherits ParameterListing
+        Private DtLiquidacionSdo As New DsInformes.DtLiquidacionSdoDataTable
+        Private DtAlbaranesNuevo As New DsInformesDos.DtAlbaranesNuevoDataTable
+
         Protected Overrides Sub GenerarDatos()
             Dim CFinal As String = ""
             Dim EmpleadoInicial As Integer = ParametroInt("EmpleadoInicial")
@@ -387,17 +390,17 @@ Partial Public Class SalesReports3
 
             ' Rows are ordered by driver, then by number, so each driver's documents are
             ' contiguous.
-            Ta.FillMasivo(azfi, campos, tablas, CFinal, "Repartidor,Numero", False, True, "")
+            Ta.FillMasivo(DtLiquidacionSdo, campos, tablas, CFinal, "Repartidor,Numero", False, True, "")
 
             Dim drO As DsInformes.DtLiquidacionSdoRow
-            For Each drO In azfi.Select
+            For Each drO In DtLiquidacionSdo.Select
                 ' The document number is derived from the series and number of the header row.
                 Dim NumDoc As Decimal = DocumentoVenta.gzl(drO.Serie, drO.Numero)
                 ' Each fetched header adds one row to azfj; the last four arguments are always 0,
                 ' "" and 0.
-                azfj.apew(drO.Total_Con_Propina, drO.Fecha, drO.Numero_Documento, drO.Numero, drO.Repartidor, drO.Nombre, drO.Serie, NumDoc, 0, "", 0)
+                DtAlbaranesNuevo.apew(drO.Total_Con_Propina, drO.Fecha, drO.Numero_Documento, drO.Numero, drO.Repartidor, drO.Nombre, drO.Serie, NumDoc, 0, "", 0)
             Next
-            EnlazarListado(azfj)
+            EnlazarListado(DtAlbaranesNuevo)
         End Sub
     End Class
 

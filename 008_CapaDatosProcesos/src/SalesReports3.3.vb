@@ -8,6 +8,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class InvitationsByEmployee
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub ImprimirListado(ByVal work As CapaUtil.zClsListado.VarTrabajo, ByVal settings As PrintSettings, ByVal printer As CapaUtil.zClsImpresionGeneral)
 
@@ -102,7 +103,7 @@ Partial Public Class SalesReports3
             Dim totalAmount As Decimal = Decimal.Zero
             Dim totalInvitation As Decimal = Decimal.Zero
 
-            For Each row In azbs
+            For Each row In TablaGeneral
                 text1 = CapaUtil.zFormatStr.sDecimal(row.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Ninguno, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 text2 = CapaUtil.zFormatStr.sString(row.Cadena1, descWidth, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 quantityText = CapaUtil.zFormatStr.sDecimal(row.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Decimales, 3, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
@@ -163,6 +164,9 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DetailListingReport
         Inherits ParameterListing
+        Private TablaDocumentos As New DsInformesPuente.DtDocCabe1DataTable
+        Private TablaIva As New DsInformes.IvaDataTable
+        Private TablaFormasPago As New DsInformes.FpDataTable
 
 
         Protected Overrides Sub GenerarDatos()
@@ -207,7 +211,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             ' Sorting by Terminal first is what the grouping loop below depends on.
-            Ta.FillMasivo(azbt, "Serie,Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5,Total_Documento" & ",Fecha,Comensales", "Documentos_Cabecera", filter, "Terminal,Fecha,Numero", False, True, "")
+            Ta.FillMasivo(TablaDocumentos, "Serie,Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5,Total_Documento" & ",Fecha,Comensales", "Documentos_Cabecera", filter, "Terminal,Fecha,Numero", False, True, "")
             Ta.FillMasivo(paymentForms, "*", "FormasDePago", "", "", False, True, "")
 
             payments = DocumentoVenta.gzn(filter)
@@ -224,7 +228,7 @@ Partial Public Class SalesReports3
             Dim index As Integer
             Dim lastTerminal As Decimal = 0
 
-            For Each docRow In azbt.Select()
+            For Each docRow In TablaDocumentos.Select()
                 Dim found As Boolean
                 found = False
                 Dim paymentFilter As String
@@ -241,10 +245,10 @@ Partial Public Class SalesReports3
 
             Next
             ' Leaves the Primera_FormaPago edits committed, with every row in the Unchanged state.
-            azbt.AcceptChanges()
+            TablaDocumentos.AcceptChanges()
 
 
-            For Each docRow In azbt.Rows
+            For Each docRow In TablaDocumentos.Rows
                 ' Documents come sorted by Terminal, Fecha, Numero, so a change of terminal closes
                 ' the previous terminal's group. Its VAT and payment summaries are written and the
                 ' accumulators cleared before the new row is added. Zero means "no previous
@@ -253,7 +257,7 @@ Partial Public Class SalesReports3
 
                     For index = 0 To 99
                         If vatBases(index) <> Decimal.Zero Then
-                            azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
+                            TablaIva.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -283,7 +287,7 @@ Partial Public Class SalesReports3
 
                     For index = 1 To 99
                         If paymentCodes(index) > 0 Then
-                            azbu.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
+                            TablaFormasPago.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -395,7 +399,7 @@ Partial Public Class SalesReports3
             ' terminal 0 can be summarised.
             For index = 0 To 99
                 If vatBases(index) <> Decimal.Zero Then
-                    azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
+                    TablaIva.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
                 End If
             Next
 
@@ -414,15 +418,15 @@ Partial Public Class SalesReports3
 
             For index = 1 To 99
                 If paymentCodes(index) > 0 Then
-                    azbu.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
+                    TablaFormasPago.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
                 End If
             Next
 
             Ta.FillMasivo(terminals, "*", "Terminales", "", "", False, True, "")
 
-            EnlazarListado(azbt)
-            EnlazarSublistado("ResumenIva", azbv)
-            EnlazarSublistado("ResumenFp", azbu)
+            EnlazarListado(TablaDocumentos)
+            EnlazarSublistado("ResumenIva", TablaIva)
+            EnlazarSublistado("ResumenFp", TablaFormasPago)
             EnlazarSublistado("sTerminal", terminals)
 
 

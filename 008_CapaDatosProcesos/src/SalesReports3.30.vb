@@ -3,6 +3,8 @@ Imports Traducs.Traducs
 
 Partial Public Class SalesReports3
     Partial Class VatTerminalListing : Inherits ParameterListing
+        Private tabla As New DsInformesDos.DtAlbaranesDataTable
+        Private tablaIva As New DsInformes.IvaDataTable
 
         ''' <summary>
         ''' Loads the delivery notes (Tipo = 3) for the selected terminals, dates and shift, and
@@ -387,6 +389,8 @@ Partial Public Class SalesReports3
     ''' </summary>
     Partial Class PaymentsByClientReport
         Inherits ParameterListing
+        Private Tabla As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+        Private DeliveryNotesTable As New DsInformesDos.DtAlbaranesNuevoDataTable
 
         ''' <summary>
         ''' Lists documents other than delivery notes (Tipo &lt;&gt; 3) that are still pending, for
@@ -440,12 +444,12 @@ Partial Public Class SalesReports3
             For Each Difila In DfilaList
                 ' The number is looked up once per document from its series and number.
                 NumeroDocumentoGS = DocumentoVenta.ObtenerNumeroDocumentoGS(Difila.Serie, Difila.Numero)
-                TablaAgrupacion.AnadirFila(Difila.Total_Con_Propina, Difila.Fecha, Difila.Numero_Documento, Difila.Numero, Difila.Codigo_Cliente, Difila.Nombre_Cliente, Difila.Serie, NumeroDocumentoGS, 0, "", 0)
+                DeliveryNotesTable.AnadirFila(Difila.Total_Con_Propina, Difila.Fecha, Difila.Numero_Documento, Difila.Numero, Difila.Codigo_Cliente, Difila.Nombre_Cliente, Difila.Serie, NumeroDocumentoGS, 0, "", 0)
             Next
             ' Marks the added rows as unchanged once the grouping table is filled and before it is
             ' bound to the report.
-            TablaAgrupacion.AcceptChanges()
-            EnlazarListado(TablaAgrupacion)
+            DeliveryNotesTable.AcceptChanges()
+            EnlazarListado(DeliveryNotesTable)
         End Sub
     End Class
 End Class

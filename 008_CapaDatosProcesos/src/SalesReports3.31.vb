@@ -220,6 +220,10 @@ Partial Public Class SalesReports3
 
     Partial Public Class CashDailyReportData
         Inherits ParameterListing
+        Private CashLinesTable As New DsCaja.Caja_LineasDataTable
+        Private CashSubLinesTable As New DsCaja.Caja_SubLineasDataTable
+        Private ListingTable As New DsInformes.GeneralDataTable
+        Private PaymentSummaryTable As New DsInformes.FpDataTable
 
         ''' <summary>
         ''' Fills the listing with cash sub-lines for the chosen terminals, dates and shift, and

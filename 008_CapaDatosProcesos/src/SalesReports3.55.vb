@@ -6,6 +6,9 @@ Partial Public Class SalesReports3
     ''' <summary>PUENTE PARA EL INFORME DE FORMAS DE COBRO</summary>
     Public Class PaymentFormsReport
         Inherits ParameterListing
+        Private ReportRows As New DsInformes.GeneralDataTable
+        Private VatSummaryTable As New DsInformes.IvaDataTable
+        Private PaymentSummaryTable As New DsInformes.FpDataTable
 
     ''' <summary>
     ''' Fills ReportRows, VatSummaryTable, PaymentSummaryTable and the header parameters, then binds
@@ -68,7 +71,7 @@ Partial Public Class SalesReports3
 
         ' The same filter feeds both the document headers and the payment lines from gzn, so both
         ' sets cover the same documents.
-        Ta.FillMasivo(azjh, "*", "Documentos_Cabecera", vSQLGenerar, "Terminal,Fecha,Numero", False, True, "")
+        Ta.FillMasivo(dt3, "*", "Documentos_Cabecera", vSQLGenerar, "Terminal,Fecha,Numero", False, True, "")
 
         dt = DocumentoVenta.gzn(vSQLGenerar)
 
@@ -105,7 +108,7 @@ Partial Public Class SalesReports3
         Dim vD As String() = Nothing
         ' Distinct terminals are collected in ascending order, with each description kept in vD at
         ' the same index.
-        For Each dr In azjh.Select("", "Terminal")
+        For Each dr In dt3.Select("", "Terminal")
             If dr.Terminal <> vT1 Then
                 vT1 = dr.Terminal
                 i1 += 1
@@ -126,7 +129,7 @@ Partial Public Class SalesReports3
         vFechaAct = "01/01/1500"
         Dim vF3 As DateTime() = Nothing
         Dim KParaSubt As Decimal = 0
-        For Each dr In azjh.Select("", "Fecha")
+        For Each dr In dt3.Select("", "Fecha")
             If dr.Fecha <> vFechaAct Then
                 vFechaAct = dr.Fecha
                 J1 += 1
@@ -155,7 +158,7 @@ Partial Public Class SalesReports3
                 PPwr = 0
                 vFP = ""
                 vSerie = ""
-                For Each dr In azjh.Select("Fecha = " + CapaUtil.zSQL.FechaMem(vF3(n2)) + " AND Terminal = " & vT(n1), "Serie")
+                For Each dr In dt3.Select("Fecha = " + CapaUtil.zSQL.FechaMem(vF3(n2)) + " AND Terminal = " & vT(n1), "Serie")
                     ' TotalDoc sums the documents reached by this loop and is later compared with
                     ' the payments collected.
                     TotalDoc += dr.Total_Documento
@@ -477,7 +480,7 @@ Partial Public Class SalesReports3
         Dim TerminalQ1 As Decimal = 0
         ' This summary covers every document regardless of terminal or date. TerminalQ1 ends as
         ' the terminal of the last row and is passed with each summary line.
-        For Each dr In azjh.Rows
+        For Each dr In dt3.Rows
             Propinas += dr.Propina
             If (dr.Base1 <> 0) Then
                 rb = 0

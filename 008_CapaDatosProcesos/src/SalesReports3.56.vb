@@ -8,6 +8,9 @@ Partial Public Class SalesReports3
 
     Partial Public Class TerminalSalesReport
         Inherits ParameterListing
+        Private TablaCabeceras As New DsInformesPuente.DtDocCabe1DataTable
+        Private TablaResumenIva As New DsInformes.IvaDataTable
+        Private TablaResumenFp As New DsInformes.FpDataTable
 
 #Region "General"
 
@@ -83,7 +86,7 @@ Partial Public Class SalesReports3
             ' below depends on that order, and so do the terminal list and the date headings in
             ' WriteReportBody. If OpcionListar matches none of the options, ClausulaWhere is still
             ' empty here.
-            Ta.FillMasivo(azjo, "Serie,Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5,Total_Documento,Fecha,Comensales", "Documentos_Cabecera", ClausulaWhere, "Terminal,Fecha,Numero", False, True)
+            Ta.FillMasivo(TablaCabeceras, "Serie,Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5,Total_Documento,Fecha,Comensales", "Documentos_Cabecera", ClausulaWhere, "Terminal,Fecha,Numero", False, True)
             Dim FormasDePago As New DsFormasDePago.FormasDePagoDataTable
             Dim Pagos As New DsInformesPuente.DtFormasPagoNuevoDataTable
             Dim PagoRow As DsInformesPuente.DtFormasPagoNuevoRow
@@ -107,7 +110,7 @@ Partial Public Class SalesReports3
             Dim Existe As Boolean
             Dim ClauseWherePago As String
             Dim term, term1 As Integer
-            For Each Documentos In azjo.Select
+            For Each Documentos In TablaCabeceras.Select
                 Existe = False
                 ' Linea = 1 selects the first payment row of the document. If several rows match,
                 ' the last one iterated wins. With none, Primera_FormaPago is set to 0.
@@ -124,7 +127,7 @@ Partial Public Class SalesReports3
             Next
 
             ' Commits the Primera_FormaPago assignments so the rows no longer show as modified.
-            azjo.AcceptChanges()
+            TablaCabeceras.AcceptChanges()
 
             ' Parallel slots for the current terminal hold a rate, the base summed for it and the
             ' tax summed for it. Empty slots hold rate 0, so a 0 rate matches the first empty
@@ -136,13 +139,13 @@ Partial Public Class SalesReports3
             Dim posicion1 As Integer = 0
             Dim terminal As Decimal
             terminal = 0
-            For Each Documentos In azjo.Rows
+            For Each Documentos In TablaCabeceras.Rows
                 ' terminal starts at 0, so the first row writes nothing. A terminal's rate and
                 ' payment summaries are written only when the terminal number changes.
                 If terminal <> 0 And Documentos.Terminal <> terminal Then
                     For term1 = 0 To 99
                         If iva_base(term1) <> 0 Then
-                            azjp.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
+                            TablaResumenIva.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
                         End If
                     Next
 
@@ -179,7 +182,7 @@ Partial Public Class SalesReports3
                     ' accumulated but never written.
                     For term1 = 1 To 99
                         If Forma(term1) > 0 Then
-                            azjq.axfs((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
+                            TablaResumenFp.axfs((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
                         End If
                     Next
                     ' Resets the payment accumulators for the next terminal. Index 0 is not
@@ -283,7 +286,7 @@ Partial Public Class SalesReports3
             ' would be summarized.
             For term1 = 0 To 99
                 If iva_base(term1) <> 0 Then
-                    azjp.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
+                    TablaResumenIva.axgc((term1), zSQL.FechaMinima, iva_impIva_base(term1), iva_base(term1), iva_impIva(term1), 0, 0, 0, NombreImpuesto, " ", " ", terminal)
                 End If
             Next
 
@@ -301,7 +304,7 @@ Partial Public Class SalesReports3
             Next
             For term1 = 1 To 99
                 If Forma(term1) > 0 Then
-                    azjq.axfs((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
+                    TablaResumenFp.axfs((term1), zSQL.FechaMinima, Forma(term1), ImpForma(term1), 0, NumForma(term1), 0, 0, ForDes(term1), " ", " ", terminal)
                 End If
             Next
 
@@ -313,9 +316,9 @@ Partial Public Class SalesReports3
             Descr1 = TerminalMaintenanceValidator.akeb(ParametroDec("TerminalFinal"))
             AsignarParametro("DescTermFin", Descr1)
 
-            EnlazarListado(azjo)
-            EnlazarSublistado("ResumenIva", azjp)
-            EnlazarSublistado("ResumenFP", azjq)
+            EnlazarListado(TablaCabeceras)
+            EnlazarSublistado("ResumenIva", TablaResumenIva)
+            EnlazarSublistado("ResumenFP", TablaResumenFp)
 
         End Sub
 
@@ -398,7 +401,7 @@ Partial Public Class SalesReports3
             ' Collects the distinct terminals in the order met. Because rows are sorted by
             ' Terminal, each appears once. With no rows TerminalInicial stays -1 and the loop
             ' below prints nothing.
-            For Each Documentos In azjo.Rows
+            For Each Documentos In TablaCabeceras.Rows
                 If Documentos.Terminal <> PrimeraTerminal Then
                     PrimeraTerminal = Documentos.Terminal
                     TerminalInicial = TerminalInicial + 1
@@ -448,7 +451,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(Traducs.Traducs.Traduc(5032) & "                " & Traducs.Traducs.Traduc(4068) & "   " & NombreImpuesto & "     " & Traducs.Traducs.Traduc(3777) & " R FP")
                 Imp.EscribirTexto(vt.Ralla)
 
-                For Each Documentos In azjo.Rows
+                For Each Documentos In TablaCabeceras.Rows
                     If Documentos.Terminal = TerminalesFichero(term) Then
 
                         ' A date heading is printed whenever the date changes, which relies on
@@ -491,7 +494,7 @@ Partial Public Class SalesReports3
                 Imp.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, vt.Ancho, zFormatStr.TipoAlineado.Centro))
                 Imp.EscribirTexto(" ")
                 Imp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
-                For Each iva_impIva In azjp.Select()
+                For Each iva_impIva In TablaResumenIva.Select()
                     If iva_impIva.Terminal = TerminalesFichero(term) Then
                         Base1 = zFormatStr.sDecimal(iva_impIva.Numerico1, zFormatStr.TipoDecimales.No_Usar, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                         IVA1 = zFormatStr.sDecimal(iva_impIva.Numerico2, zFormatStr.TipoDecimales.Posiciones, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
@@ -511,7 +514,7 @@ Partial Public Class SalesReports3
                 ' totals for this terminal.
                 Importe_IVA = 0
 
-                For Each formasPago In azjq.Select()
+                For Each formasPago In TablaResumenFp.Select()
                     If formasPago.Terminal = TerminalesFichero(term) Then
                         Num_Print = zFormatStr.sDecimal(formasPago.Numerico1, zFormatStr.TipoDecimales.Sin_Decimales, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         DesFPago = zFormatStr.sString(formasPago.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)

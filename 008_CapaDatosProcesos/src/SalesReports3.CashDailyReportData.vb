@@ -68,7 +68,7 @@ Partial Public Class SalesReports3
             Dim iIndexFa As Integer = -1
             Dim TerminalAnterior As Decimal = -1
             Dim a_Terminales As Decimal() = Nothing
-            Lineas = azfu.Select("", "Numerico1")
+            Lineas = ListingTable.Select("", "Numerico1")
             For Each CABs In Lineas
                 ' Example: Numerico1 values 1, 1, 3 give a_Terminales = {1, 3} and iIndexFa = 1.
                 If CABs.Numerico1 <> TerminalAnterior Then
@@ -104,7 +104,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(4265) + "          " + Traduc(4041).ToUpper + "                 " + Traduc(3370).ToUpper + " EMP")
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 ' Info.
-                LinFamilia = azfu.Select("", "Numerico1,Fecha,Numerico2,Numerico3")
+                LinFamilia = ListingTable.Select("", "Numerico1,Fecha,Numerico2,Numerico3")
                 For iterar = 0 To LinFamilia.Length - 1
                     CABs = CType(LinFamilia(iterar), CapaDatosProcesos.DsInformes.GeneralRow)
                     If CABs.Numerico1 = a_Terminales(k) Then
@@ -163,7 +163,7 @@ Partial Public Class SalesReports3
                 ImporteTotal = 0
                 ' azfv is read in its own order and filtered by terminal. Its total is kept apart
                 ' from the sales total printed above.
-                For Each CAB2s In azfv
+                For Each CAB2s In PaymentSummaryTable
                     If CAB2s.Terminal = a_Terminales(k) Then
                         ' Escribir linea
                         Cadena1 = zFormatStr.sDecimal(CAB2s.Numerico1, zFormatStr.TipoDecimales.Entero_Sin_Separador_Miles, 0, True, False, 2,

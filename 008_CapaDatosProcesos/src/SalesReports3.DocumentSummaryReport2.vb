@@ -9,6 +9,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DocumentSummaryReport2
         Inherits ParameterListing
+        Private TablaDocumentos As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
 
         Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
             Dim Cadena As String
@@ -58,7 +59,7 @@ Partial Public Class SalesReports3
             Dim a_Terminales As Decimal() = Nothing
             ' Terminals are taken in azfw order without sorting, so rows must arrive grouped by
             ' Terminal. A terminal whose rows are split is added twice and its block prints twice.
-            For Each CAB In azfw
+            For Each CAB In TablaDocumentos
                 If CAB.Terminal <> TerminalAnterior Then
                     TerminalAnterior = CAB.Terminal
                     iIndexFa += 1
@@ -96,7 +97,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 ' All of azfw is read again for each terminal, and only rows of the current one
                 ' are printed and summed.
-                For Each CAB In azfw
+                For Each CAB In TablaDocumentos
                     If CAB.Terminal = a_Terminales(k) Then
                         If CAB.Fecha <> FechaUltima Then
                             oS.EscribirTexto(Traduc(6068) & CAB.Fecha)

@@ -2,6 +2,10 @@ Partial Public Class SalesReports3
 
     Partial Public Class CashSummaryReport
         Inherits ParameterListing
+        Private DtListado As New DsInformes.GeneralDataTable
+        Private DtIvas As New DsInformes.IvaDataTable
+        Private DtResumenCaja As New CapaDatos.DsCaja.Caja_LineasDataTable
+        Private DtResumenFP As New DsInformes.FpDataTable
 
         ''' <summary>
         ''' Builds four data sets for the report: invoice totals by terminal, type and series, VAT
@@ -298,7 +302,7 @@ Partial Public Class SalesReports3
             ' When set, archived periods of the selected terminals whose start date lies inside
             ' the date range are re-copied and their lines merged into the table read from the
             ' database.
-            If bSiG_Detectado_Nubes Then    'COGEMOS LAS DE ARCHIVO
+            If CierreCentralizado Then    'COGEMOS LAS DE ARCHIVO
                 Dim oSG As New CashClosing(True, True, True, False)
                 Dim nActualizableNube As Decimal = 0
                 For Each nFila In TerminalMaintenanceValidator.ObtenerPeriodos(ParametroSQL("OpcionListar"), ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"))
@@ -328,7 +332,7 @@ Partial Public Class SalesReports3
             ' Only concepts up to 101, plus 106, count toward the payment-method totals.
             Dim sFullWhere As String = sWhere & " AND (Num_Concepto <= 101 OR Num_Concepto = 106)"
             Ta.FillMasivo(oDtRDFP, "*", sFrom, sFullWhere, "FormaPago", False, True, "")
-            If bSiG_Detectado_Nubes Then    'COGEMOS LAS DE ARCHIVO
+            If CierreCentralizado Then    'COGEMOS LAS DE ARCHIVO
                 Dim oSG As New CashClosing(True, True, True, False)
                 Dim nActualizableNube As Decimal = 0
                 For Each nFila In TerminalMaintenanceValidator.ObtenerPeriodos(ParametroSQL("OpcionListar"), ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"))

@@ -6,6 +6,9 @@ Partial Public Class SalesReports3
 
 	Partial Public Class EmployeeClosingListing
 		Inherits ParameterListing
+		Private DtDocCabe As New DsInformesPuente.DtDocCabeDataTable
+		Private DtCamareros As New CapaDatos.DsCamareros.CamarerosDataTable
+		Private DsImpuestosAcumuladosFp As New DsInformes.FpDataTable
 
 		''' <summary>
 		''' This method fills DtDocCabe with the filtered documents and DsImpuestosAcumuladosFp with
