@@ -9427,3 +9427,11 @@ CREATE TABLE [dbo].[Documentos_Cabecera] (
     CONSTRAINT [PK_Documentos_Cabecera] PRIMARY KEY ([Serie], [Numero])
 )
 GO
+CREATE TABLE [dbo].[Conceptos_Caja] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Concepto] varchar(40) NULL,
+    [Descripcion_Apunte] varchar(40) NULL,
+    [Opcion_Concepto] decimal(1, 0) NULL,
+    CONSTRAINT [PK_Conceptos_Caja] PRIMARY KEY ([Codigo])
+)
+GO

@@ -6,6 +6,8 @@ Partial Public Class SalesReports3
 
 Partial Public Class DeliveryNoteListing
     Inherits ParameterListing
+    Private dtAlbaranesNuevo As New DsInformesDos.DtAlbaranesNuevoDataTable
+    Private dtAlbaranesNuevoDos As New DsInformes.FpDataTable
 
 #Region "Rutinas generadoras de datos"
 

@@ -61,7 +61,7 @@ Partial Public Class SalesReports3
             ' Sorting by Terminal makes repeated terminals adjacent, so comparing against the
             ' previous value collects each terminal once. With no rows, NumTerminales stays -1, no
             ' terminal block prints and Terminales stays Nothing.
-            For Each fila2 As CapaDatosProcesos.DsInformesDos.DtDocIvaFacRecRow In azdn.Select("", "Terminal")
+            For Each fila2 As CapaDatosProcesos.DsInformesDos.DtDocIvaFacRecRow In DtDocIvaFacRec.Select("", "Terminal")
                 If fila2.Terminal <> TerminalAnterior Then
                     TerminalAnterior = fila2.Terminal
                     NumTerminales = NumTerminales + 1
@@ -121,7 +121,7 @@ Partial Public Class SalesReports3
 
                 ' No sort order is given, so grouping by day relies on each day's rows being
                 ' adjacent. A date that comes back after another date prints as a second group.
-                For Each fila In azdn.Select("Terminal = " & CStr(Terminales(rb)))
+                For Each fila In DtDocIvaFacRec.Select("Terminal = " & CStr(Terminales(rb)))
                     ' Cambio de fecha: imprime lo acumulado
                     If FechaAnterior > CDate("01/01/1500") And fila.Fecha <> FechaAnterior Then
                         ' All 1000 slots are scanned here, but only the first 100 can be filled by
@@ -313,7 +313,7 @@ Partial Public Class SalesReports3
 
                 ' Per-rate summary from a separate table, ordered by rate (Numerico1). The TOTAL
                 ' column is Numerico2 + Numerico3.
-                For Each filaIva As CapaDatosProcesos.DsInformes.IvaRow In azdo.Select("Terminal = " & CStr(Terminales(rb)), "Numerico1")
+                For Each filaIva As CapaDatosProcesos.DsInformes.IvaRow In Dbug.Select("Terminal = " & CStr(Terminales(rb)), "Numerico1")
                     Cadena = zFormatStr.sDecimal(filaIva.Numerico1, zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cadena1 = zFormatStr.sDecimal(filaIva.Numerico2, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     Cadena2 = zFormatStr.sDecimal(filaIva.Numerico3, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
@@ -334,7 +334,7 @@ Partial Public Class SalesReports3
                 ClsImp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto & "     TOTAL")
 
                 ' No sort order is given, so rates print in table order.
-                For Each totIva As CapaDatosProcesos.DsInformes.IvaRow In azdp.Select()
+                For Each totIva As CapaDatosProcesos.DsInformes.IvaRow In DbugDos.Select()
                     Cadena = zFormatStr.sDecimal(totIva.Numerico1, zFormatStr.TipoDecimales.Porcentaje, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cadena1 = zFormatStr.sDecimal(totIva.Numerico2, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
                     Cadena2 = zFormatStr.sDecimal(totIva.Numerico3, zFormatStr.TipoDecimales.Importe, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)

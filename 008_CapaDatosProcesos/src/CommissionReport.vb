@@ -76,7 +76,7 @@ Partial Public Class SalesReports3
             ' Rows are sorted by Numerico2, then Numerico1, then Fecha. The break checks below
             ' compare each row only with the previous one, so they rely on this order to keep each
             ' group and code together.
-            For Each row In azhj.Select("", "Numerico2,Numerico1,Fecha")
+            For Each row In ClsListado.Select("", "Numerico2,Numerico1,Fecha")
                 ' A lastGroup of zero means no row has been printed yet, so the first row opens
                 ' the first group and code headers.
                 If lastGroup = 0D Then

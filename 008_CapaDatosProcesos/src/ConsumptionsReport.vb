@@ -11,6 +11,7 @@ Partial Public Class SalesReports3
     ''' profit, followed by the three totals.
     ''' </summary>
     Public Class ConsumptionsReport : Inherits ParameterListing
+        Private DtGeneral As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As VarTrabajo, ByVal InformesConfig As PrintSettings, ByVal ImpresionGeneral As zClsImpresionGeneral)
 

@@ -5,6 +5,9 @@ Imports Traducs.Traducs
 Partial Public Class SalesReports3
     Partial Public Class DeliveryCommissionReport
         Inherits ParameterListing
+        Private ComisionPLUTable As New DsInformes.DtComisionPLUDataTable
+        Private CommissionResultTable2 As New DsInformes.GeneralDataTable
+
         Protected Overrides Sub GenerarDatos()
             Dim articulo As New ArticuloMantenimiento(False, False, False, False, False, False, False, False, False, False, False)
             Dim repartidores As DsRepartidores.RepartidoresDataTable = New DsRepartidores.RepartidoresDataTable

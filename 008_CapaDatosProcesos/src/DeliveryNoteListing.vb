@@ -99,7 +99,7 @@ Partial Public Class SalesReports3
             ' Grouping depends on this sort: client and document breaks are found by comparing
             ' each row with the previous one, so rows of one client, and of one note, must be
             ' consecutive.
-            DtFilas = azik.Select("", "Codigo_Cliente,Fecha,Numero_Documento")
+            DtFilas = dtAlbaranesNuevo.Select("", "Codigo_Cliente,Fecha,Numero_Documento")
             Codigo_Cliente = 0
             wNum_Factura = ""
             For I = 0 To DtFilas.Length - 1
@@ -230,7 +230,7 @@ Partial Public Class SalesReports3
             Dim wfp As DsInformes.FpRow
             ' The payment methods are listed in order of Numerico1, which is printed as a
             ' two-character code.
-            For Each wfp In azij.Select("", "Numerico1")
+            For Each wfp In dtAlbaranesNuevoDos.Select("", "Numerico1")
                 LineaL = zFormatStr.sDecimal(wfp.Numerico1, zFormatStr.TipoDecimales._0, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                 LineaC = zFormatStr.sString(wfp.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
                 LineaB = zFormatStr.sDecimal(wfp.Numerico2, zFormatStr.TipoDecimales._2, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)

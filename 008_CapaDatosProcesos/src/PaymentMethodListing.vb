@@ -3,6 +3,9 @@ Imports CapaUtil
 Partial Public Class SalesReports3
 Partial Public Class PaymentMethodListing
     Inherits ParameterListing
+    Private DtDocCabe As New DsInformesPuente.DtDocCabeDataTable
+    Private DtCamareros As New CapaDatos.DsCamareros.CamarerosDataTable
+    Private DsImpuestosAcumuladosFp As New DsInformes.FpDataTable
 
 
 #Region "Fuentes de datos"
@@ -84,7 +87,7 @@ Partial Public Class PaymentMethodListing
 
 
         'paso 1 creamos la tabla de los datos. 
-        Ta.FillMasivo(azbk, "Serie,Numero,Numero_Documento,Fecha,Hora_Cierre,Empleado_Cierre,Total_Con_Propina,Comensales", "Documentos_Cabecera", StrSQL, "Empleado_Cierre,Numero", False, True, "")
+        Ta.FillMasivo(DtDocCabe, "Serie,Numero,Numero_Documento,Fecha,Hora_Cierre,Empleado_Cierre,Total_Con_Propina,Comensales", "Documentos_Cabecera", StrSQL, "Empleado_Cierre,Numero", False, True, "")
 
         Ta.FillMasivo(DtFormas, "*", "FormasDePago", "", "", False, True, "")
 
@@ -106,10 +109,10 @@ Partial Public Class PaymentMethodListing
         Dim DrRow As CapaDatos.DsFormasDePago.FormasDePagoRow
         Dim DrCAPI As CapaDatos.DsFormasDePago.FormasDePagoRow
 
-        ' This is a control break on azbk, which the fill above orders by Empleado_Cierre. An
+        ' This is a control break on DtDocCabe, which the fill above orders by Empleado_Cierre. An
         ' employee's payments are written out only when the next employee's first document
         ' arrives, so rows must stay grouped by employee.
-        For Each DrCab In azbk.Rows
+        For Each DrCab In DtDocCabe.Rows
 
 
             ' xEmpAct = 0 means no employee has been read yet, so the first row never triggers a
@@ -135,7 +138,7 @@ Partial Public Class PaymentMethodListing
 
                 For xForma As Integer = 1 To 99
                     If FpImporte(xForma) > 0 Then
-                        azbj.axfs(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
+                        DsImpuestosAcumuladosFp.axfs(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
                     End If
                 Next
 
@@ -144,7 +147,7 @@ Partial Public Class PaymentMethodListing
                 ' outside the 1 to 99 method range, so it cannot collide with a real method.
                 If SumVentas <> xVentas Then
                     Dim Diferencia As Decimal = xVentas - SumVentas
-                    azbj.axfs(100, zSQL.FechaMinima, 0, Diferencia, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", xEmpAct)
+                    DsImpuestosAcumuladosFp.axfs(100, zSQL.FechaMinima, 0, Diferencia, 0, 0, 0, 0, Traducs.Traducs.Traduc(5889), " ", " ", xEmpAct)
                 End If
 
                 ' All accumulators are cleared before the next employee. Otherwise that employee's
@@ -183,17 +186,17 @@ Partial Public Class PaymentMethodListing
 
         For xForma As Integer = 1 To 99
             If FpImporte(xForma) > 0 Then
-                azbj.axfs(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
+                DsImpuestosAcumuladosFp.axfs(xForma, zSQL.FechaMinima, FpImporte(xForma), FpAlbaranes(xForma), 0, FpNumeroForm(xForma), 0, 0, FpDescripcion(xForma), " ", " ", xEmpAct)
             End If
         Next
 
 
         ' The employee table fills the "Empleado" sub-report bound below.
-        Ta.FillMasivo(azbl, "*", "Camareros", "", "Codigo", False, True, "")
+        Ta.FillMasivo(DtCamareros, "*", "Camareros", "", "Codigo", False, True, "")
 
-        EnlazarListado(azbk)
-        EnlazarSublistado("Empleado", azbl)
-        EnlazarSublistado("FormasDePago", azbj)
+        EnlazarListado(DtDocCabe)
+        EnlazarSublistado("Empleado", DtCamareros)
+        EnlazarSublistado("FormasDePago", DsImpuestosAcumuladosFp)
     End Sub
 
 #End Region
@@ -296,7 +299,7 @@ Partial Public Class PaymentMethodListing
 
         ' Rows are re-sorted by employee and Numero_Documento here, because the break logic below
         ' needs them grouped by employee.
-        For Each DrCab In azbk.Select("", "Empleado_Cierre,Numero_Documento")
+        For Each DrCab In DtDocCabe.Select("", "Empleado_Cierre,Numero_Documento")
 
             ' The header for the first employee is written here. Headers for later employees are
             ' written at the break below.
@@ -315,7 +318,7 @@ Partial Public Class PaymentMethodListing
             If (Empleado <> 0) And (Empleado <> DrCab.Empleado_Cierre) Then
                 ' primero ponemos el encabezado con las terminales, 
                 ' pues todas las formas de pago han salido de la misma terminal... supongo
-                For Each DrFp In azbj
+                For Each DrFp In DsImpuestosAcumuladosFp
                     ' Payment rows are matched on their Terminal column against the employee code.
                     If DrFp.Terminal = Empleado Then
                         StrWork1 = zFormatStr.sDecimal(DrFp.NumericoInt1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 5, zFormatStr.TipoAlineado.Derecha)
@@ -355,7 +358,7 @@ Partial Public Class PaymentMethodListing
         If Empleado > 0 Then
             ' This runs only if at least one document was read. With no documents, no employee
             ' block is printed, only the header and footer.
-            For Each DrFp In azbj
+            For Each DrFp In DsImpuestosAcumuladosFp
                 If DrFp.Terminal = Empleado Then
                     StrWork1 = zFormatStr.sDecimal(DrFp.NumericoInt1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 5, zFormatStr.TipoAlineado.Derecha)
                     StrWork2 = zFormatStr.sDecimal(DrFp.Numerico1, zFormatStr.TipoDecimales.CeroDecimales, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)

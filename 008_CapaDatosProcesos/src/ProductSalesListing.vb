@@ -12,6 +12,8 @@ Partial Public Class SalesReports3
     ''' and is printed grouped by kind.
     ''' </summary>
     Public Class ProductSalesListing : Inherits ParameterListing
+        Private DtProductosServicios As New DsInformesDos.DtProductosServiciosDataTable
+        Private DtGeneralProductos As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub GenerarDatos()
 

@@ -5,6 +5,7 @@ Partial Public Class SalesReports3
 
 Partial Public Class ProductSalesReport
     Inherits ParameterListing
+    Private DtInfDos As New DsInformes.DeparPlusDataTable
 
 	''' <summary>
 	''' Runs six grouped queries: lines, menus, fast food, treatments, supplements and packs. Each

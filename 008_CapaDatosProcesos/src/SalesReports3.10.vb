@@ -95,7 +95,7 @@ Partial Public Class SalesReports3
             ' The subtotal logic only compares each row with the previous one, so this sort by
             ' Terminal is required. Unsorted rows would print the same terminal twice, each time
             ' with its own subtotal.
-            For Each dw2 In azcl.Select("", "Terminal,Cadena1")
+            For Each dw2 In dtInformePropinas.Select("", "Terminal,Cadena1")
 
 
                 ' TerminalAnt is 0 only before the first row, provided terminal numbers are
@@ -168,7 +168,7 @@ Partial Public Class SalesReports3
 
             Dim dw4 As CapaDatos.DsCaja.Caja_LineasRow
             ' Sorting by Terminal is needed for the same previous-row break as the tip section.
-            For Each dw4 In azcn.Select("", "Terminal,Fecha")
+            For Each dw4 In dtCajaLineas.Select("", "Terminal,Fecha")
 
                 If TerminalAnt = 0 Then
                     obje.EscribirTexto(Vt.Ralla)
@@ -241,10 +241,12 @@ Partial Public Class SalesReports3
 
     Partial Public Class SalonTotalsReport
         Inherits ParameterListing
+        Private TablaDocumentos As New CapaDatosProcesos.DsInformesPuente.DtDocCabe3DataTable
+        Private TablaSalones As New CapaDatosProcesos.DsInformes.FpDataTable
 
         ''' <summary>
         ''' Builds the document filter, loads table documents, and writes one row per table per
-        ''' dining room into azco with tickets, takings and average diners.
+        ''' dining room into TablaSalones with tickets, takings and average diners.
         ''' </summary>
         Protected Overrides Sub GenerarDatos()
 
@@ -300,7 +302,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            Ta.FillMasivo(azcp, "Salon,Mesa,Total_Con_Propina,Comensales", "Documentos_Cabecera", Cadena, "Numero_Documento")
+            Ta.FillMasivo(TablaDocumentos, "Salon,Mesa,Total_Con_Propina,Comensales", "Documentos_Cabecera", Cadena, "Numero_Documento")
 
             'Creamos un array para crear los diferentes salones.
             Dim CuantosSalones As Integer
@@ -319,7 +321,7 @@ Partial Public Class SalesReports3
             SalonAnterior = -1
 
             'Cargamos el array.
-            For Each Dw1 In azcp.Select("", "Salon")
+            For Each Dw1 In TablaDocumentos.Select("", "Salon")
 
                 ' Rows are sorted by Salon, so each distinct salon is added once.
                 If Dw1.Salon <> SalonAnterior Then
@@ -349,7 +351,7 @@ Partial Public Class SalesReports3
             ' The bounds are inclusive because CuantosSalones is the last index, not a count.
             For I As Integer = 0 To CuantosSalones
                 ' Sorting by Mesa is needed for the previous-row break on table number.
-                For Each Dw1 In azcp.Select("Salon = " & Salones(I), "Mesa")
+                For Each Dw1 In TablaDocumentos.Select("Salon = " & Salones(I), "Mesa")
 
                     ' Mesa is 0 at the start of each salon, so the first row never flushes. This
                     ' relies on the filter guaranteeing Mesa > 0.
@@ -360,7 +362,7 @@ Partial Public Class SalesReports3
                         ' TotalMesaDesc holds diners, e.g. tickets of 2, 4 and 3 diners give 9 / 3
                         ' = 3.
                         MediaComensales = TotalMesaDesc / CDec(CuantasMesas)
-                        Call azco.axfs(CDec(Contar), CapaUtil.zSQL.FechaMinima, TotalMesa, TotalMesaDesc, MediaComensales, Salones(I), CInt(Mesa), CuantasMesas, "", DtoSalones(I), "", 0.0D)
+                        Call TablaSalones.axfs(CDec(Contar), CapaUtil.zSQL.FechaMinima, TotalMesa, TotalMesaDesc, MediaComensales, Salones(I), CInt(Mesa), CuantasMesas, "", DtoSalones(I), "", 0.0D)
                         CuantasMesas = 0
                         TotalMesaDesc = 0.0D
                         TotalMesa = 0.0D
@@ -376,7 +378,7 @@ Partial Public Class SalesReports3
                 If Mesa > 0 Then
                     Contar = Contar + 1
                     MediaComensales = TotalMesaDesc / CDec(CuantasMesas)
-                    Call azco.axfs(CDec(Contar), CapaUtil.zSQL.FechaMinima, TotalMesa, TotalMesaDesc, MediaComensales, Salones(I), CInt(Mesa), CuantasMesas, "", DtoSalones(I), "", 0.0D)
+                    Call TablaSalones.axfs(CDec(Contar), CapaUtil.zSQL.FechaMinima, TotalMesa, TotalMesaDesc, MediaComensales, Salones(I), CInt(Mesa), CuantasMesas, "", DtoSalones(I), "", 0.0D)
                 End If
                 ' Without this reset, the next salon's first row would compare against the old
                 ' table number. It would then flush a group with CuantasMesas = 0 and divide by
@@ -389,7 +391,7 @@ Partial Public Class SalesReports3
             Next
 
             'Enlazamos los datos
-            Me.EnlazarListado(azco)
+            Me.EnlazarListado(TablaSalones)
 
         End Sub
 

@@ -98,7 +98,7 @@ Partial Public Class SalesReports3
             ' Sorting by terminal and then by NumericoInt2 keeps each terminal's rows together.
             ' The break check below depends on that order, and unsorted rows would split one
             ' terminal into several blocks.
-            For Each Fila In azco.Select("", "NumericoInt1,NumericoInt2")
+            For Each Fila In TablaSalones.Select("", "NumericoInt1,NumericoInt2")
                 ' Zero means no row has been seen yet, so the first terminal's header is printed
                 ' here.
                 If CodTerminal = 0 Then

@@ -11,6 +11,8 @@ Partial Public Class SalesReports3
 
     Public Class MenuSalesReport
         Inherits ParameterListing
+        Private MenuReportRows As New DsInformes.DeparPlusDataTable
+        Private TotalReportRows As New DsInformes.FpDataTable
 
         ''' <summary>
         ''' Builds two queries over the same terminal, date and shift selection: per-menu units from

@@ -1,5 +1,8 @@
 Public Class SalesReports3
     Public Class DocumentSummaryReport : Inherits ParameterListing
+        Private GeneralDT As New DsInformes.GeneralDataTable
+        Private HayFM As Boolean
+
         '---------------------------------------------------------------------------------------
         ' Listado de Ventas por Ticket/Factura
         '---------------------------------------------------------------------------------------

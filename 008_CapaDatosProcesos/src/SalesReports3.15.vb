@@ -142,7 +142,7 @@ Partial Public Class SalesReports3
             FechaHasta = CDate("01/01/1500")
             ' Rows are sorted by terminal or group key, then by date. The group break below
             ' depends on rows with the same key being contiguous.
-            For Each Terminal In Me.TablaGeneral.Select("", "NumericoInt5,Fecha")
+            For Each Terminal In Me.GeneralDT.Select("", "NumericoInt5,Fecha")
                 ' Termactual starts at 0, so the first row gets a group header unless its key is
                 ' itself 0.
                 If CDec(Terminal.NumericoInt5) <> Termactual Then
@@ -209,7 +209,7 @@ Partial Public Class SalesReports3
                     l = zFormatStr.sDecimal(Media, zFormatStr.TipoDecimales.Euro, 2, True, False, 9, zFormatStr.TipoAlineado.Derecha)
                     ' The figures are the same either way. HayFSME only adds a note that table
                     ' invoices are included.
-                    If HayFSME Then
+                    If HayFM Then
                         zImp.EscribirTexto("F.S.MESAS " & i & " " & k & " " & l)
                         zImp.EscribirTexto("(Se incluye Fra. de Mesas)")
 

@@ -5,6 +5,9 @@ Imports Traducs.Traducs
 Partial Public Class SalesReports3
     Partial Public Class IvaListing
         Inherits ParameterListing
+        Private dtDocIva As New DsInformesPuente.DtDocIvaDataTable
+        Private dtDocIvaI As New DsInformes.IvaDataTable
+        Private dtDocIvaIT As New DsInformes.IvaDataTable
 
         ''' <summary>
         ''' Reads the sales document headers that match the filters and totals base and VAT by rate,

@@ -312,7 +312,7 @@ Partial Public Class SalesReports3
 
                 ' Per-terminal summary by rate, ordered by Numerico1. The total column is
                 ' Numerico2 + Numerico3.
-                For Each DtIvaContraRow In DtIva.Select("Terminal = " & CStr(Terminales(Ind_Todos)), "Numerico1")
+                For Each DtIvaContraRow In dtDocIvaI.Select("Terminal = " & CStr(Terminales(Ind_Todos)), "Numerico1")
 
                     ValorCampo = sDecimal(DtIvaContraRow.Numerico1, TipoDecimales.Imp5Dec2, 2, True, False, 5, TipoAlineado.Izquierda)
                     ValorCampo2 = sDecimal(DtIvaContraRow.Numerico2, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)
@@ -340,7 +340,7 @@ Partial Public Class SalesReports3
 
                 ' These rows are not filtered by terminal, so they cover every terminal on the
                 ' listing.
-                For Each DtIvaContraRow In DtNumericos1.Select
+                For Each DtIvaContraRow In dtDocIvaIT.Select
 
                     ValorCampo = sDecimal(DtIvaContraRow.Numerico1, TipoDecimales.Imp5Dec2, 2, True, False, 5, TipoAlineado.Izquierda)
                     ValorCampo2 = sDecimal(DtIvaContraRow.Numerico2, TipoDecimales.Imp6Dec2, 2, True, False, 10, TipoAlineado.Derecha)

@@ -9,6 +9,7 @@ Partial Public Class SalesReports3
   Public Class ListingReport
 
     Inherits ParameterListing
+      Private TablaInforme As New DsInformes.GeneralDataTable
 
     Protected Overrides Sub GenerarDatos()
 

@@ -10,6 +10,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DetailedReport
         Inherits ParameterListing
+        Private TablaFamilias As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub ImprimirListado(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)
 

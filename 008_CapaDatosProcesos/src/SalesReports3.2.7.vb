@@ -3,6 +3,7 @@ Imports CapaUtil.zClsListado.VarTrabajo
 Partial Public Class SalesReports3
     Partial Public Class PaymentListingReport
         Inherits ParameterListing
+        Private Dt_PagosComandas As New DsInformesDos.DtPagosComandasDataTable
 
         ''' <summary>
         ''' Prints the header, then for each terminal its number and description. These are followed

@@ -5,6 +5,10 @@ Imports CapaDatos
 Partial Public Class SalesReports3
     Partial Public Class IvaSummaryListing
         Inherits ParameterListing
+        Private DtDocIvaFacRec As New DsInformesDos.DtDocIvaFacRecDataTable
+        Private Dbug As New DsInformes.IvaDataTable
+        Private DbugDos As New DsInformes.IvaDataTable
+
         '==============================================================
         ' Generar Datos
         '==============================================================

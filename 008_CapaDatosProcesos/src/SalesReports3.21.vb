@@ -8,11 +8,14 @@ Partial Public Class SalesReports3
 	''' </summary>
 	Public Class DocumentVatListing
 		Inherits ParameterListing
+		Private TablaDocumentos As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+		Private TablaGeneral As New DsInformes.GeneralDataTable
+		Private TablaIva As New DsInformes.IvaDataTable
 
 #Region "GenerarDatos"
 
 		''' <summary>
-		''' Fills azdv with one row per rate per group and azdu with one row per rate for the whole
+		''' Fills TablaGeneral with one row per rate per group and TablaIva with one row per rate for the whole
 		''' period, then binds both to the report.
 		''' </summary>
 		Protected Overrides Sub GenerarDatos()
@@ -39,7 +42,7 @@ Partial Public Class SalesReports3
 					filtro = "Tipo = 6 AND Terminal = " & ParametroSQL("TerminalInicial") & " AND " & campoFecha & " >= " & ParametroSQL("FechaInicial") & " AND " & campoFecha & " <= " & ParametroSQL("FechaFinal") & " AND Turno = " & ParametroSQL("Turno")
 				End If
 			End If
-			Ta.FillMasivo(azdt, "*", "Documentos_Cabecera", filtro, "Fecha,Numero", False, True, "")
+			Ta.FillMasivo(TablaDocumentos, "*", "Documentos_Cabecera", filtro, "Fecha,Numero", False, True, "")
 
 			' -1 means no dates. With no rows the per-day loop below runs zero times and fechas
 			' stays Nothing.
@@ -64,7 +67,7 @@ Partial Public Class SalesReports3
 			Dim cortarTrasDocumento As Boolean
 
 			If modoLectura = PrintMode.Normal Then
-				For Each fila In azdt
+				For Each fila In TablaDocumentos
 					If fila.Fecha <> fechaAnterior Then
 						fechaAnterior = fila.Fecha
 						numFechas += 1
@@ -77,7 +80,7 @@ Partial Public Class SalesReports3
 					End If
 				Next
 			Else
-				For Each fila In azdt
+				For Each fila In TablaDocumentos
 					If fila.Fecha_Sistema <> fechaAnterior Then
 						fechaAnterior = fila.Fecha_Sistema
 						numFechas += 1
@@ -110,7 +113,7 @@ Partial Public Class SalesReports3
 				serieAnterior = ""
 				' Rows of the day come ordered by Serie, so each series forms one contiguous run
 				' and a change of Serie closes the previous one.
-				For Each fila In azdt.Select(campoFecha & " = " & zSQL.FechaMem(fechas(nFecha)), "Serie")
+				For Each fila In TablaDocumentos.Select(campoFecha & " = " & zSQL.FechaMem(fechas(nFecha)), "Serie")
 					' The current receipt is added before the break checks. A break resets
 					' acumulado to this receipt's total, so it counts toward the group it starts.
 					acumulado += fila.Total_Documento
@@ -125,7 +128,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -153,7 +156,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -182,7 +185,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -308,7 +311,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -334,7 +337,7 @@ Partial Public Class SalesReports3
 				For g As Integer = 0 To 99
 					If usados(g) = True Then
 						contador += 1
-						azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+						TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 						indice = 0
 					End If
 				Next
@@ -357,7 +360,7 @@ Partial Public Class SalesReports3
 			Dim terminalResumen As Decimal = 0
 			' The summary covers every fetched row, ignoring days, series and breaks. The terminal
 			' shown is that of the last row.
-			For Each fila In azdt.Rows
+			For Each fila In TablaDocumentos.Rows
 				If fila.Base1 <> 0 Then
 					indice = 0
 					For t1 = 0 To 99
@@ -448,12 +451,12 @@ Partial Public Class SalesReports3
 			For t1 = 0 To 99
 				If usados(t1) = True Then
 					' Summary rows carry FechaMinima instead of a real date.
-					azdu.axgc(t1, zSQL.FechaMinima, porcentajes(t1), bases(t1), cuotas(t1), 0, 0, 0, " ", " ", " ", terminalResumen)
+					TablaIva.axgc(t1, zSQL.FechaMinima, porcentajes(t1), bases(t1), cuotas(t1), 0, 0, 0, " ", " ", " ", terminalResumen)
 				End If
 			Next
 
-			EnlazarListado(azdv)
-			EnlazarSublistado("ResumenIva", azdu)
+			EnlazarListado(TablaGeneral)
+			EnlazarSublistado("ResumenIva", TablaIva)
 		End Sub
 
 #End Region
@@ -527,8 +530,8 @@ Partial Public Class SalesReports3
 			impresion.EscribirTexto(col4)
 			impresion.EscribirTexto(vt.Ralla)
 
-			For Each linea In azdv
-				' azdv rows are in date order, so the day header prints once per date.
+			For Each linea In TablaGeneral
+				' TablaGeneral rows are in date order, so the day header prints once per date.
 				If linea.Fecha <> fechaAnterior Then
 					col1 = zFormatStr.sFecha(linea.Fecha, zFormatStr.TipoFecha.DiaStr, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
 					col2 = zFormatStr.sString(linea.Cadena1, 40, zFormatStr.TipoAlineado.Izquierda)
@@ -557,8 +560,8 @@ Partial Public Class SalesReports3
 			impresion.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, vt.Ancho, zFormatStr.TipoAlineado.Centro))
 			impresion.EscribirTexto(" ")
 			impresion.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
-			' Summary lines come from azdu: rate, base and VAT per rate for the whole period.
-			For Each lin2 As CapaDatosProcesos.DsInformes.IvaRow In azdu
+			' Summary lines come from TablaIva: rate, base and VAT per rate for the whole period.
+			For Each lin2 As CapaDatosProcesos.DsInformes.IvaRow In TablaIva
 				col1 = zFormatStr.sDecimal(lin2.Numerico1, zFormatStr.TipoDecimales.Porcentajes, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
 				col2 = zFormatStr.sDecimal(lin2.Numerico2, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 				col3 = zFormatStr.sDecimal(lin2.Numerico3, zFormatStr.TipoDecimales.Presentacionespeciales, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)

@@ -4,6 +4,8 @@ Partial Public Class SalesReports3
 
     Public Class TableInvitationListing
         Inherits ParameterListing
+        Private tablaMesasInvita As New DsInformes.DtMesasInvitaDataTable
+        Private tablaGeneral As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub GenerarDatos()
             Dim oDtGeneral As DsInformes.DtMesasInvitaRow

@@ -7,6 +7,8 @@ Imports Traducs.Traducs
 Partial Public Class SalesReports3
     Partial Public Class CommissionByPluReport
         Inherits ParameterListing
+        Private ComisionPLUTable As New DsInformes.DtComisionPLUDataTable
+        Private TablaGeneral As New DsInformes.GeneralDataTable
 
         ''' <summary>
         ''' Loads the waiters in range and the sales lines grouped per waiter and product. It then
@@ -172,7 +174,7 @@ Partial Public Class SalesReports3
                                     "Documentos_Lineas.Descripcion_Auxiliar, " & _
                                     "Articulos.Descripcion"
 
-            Ta.FillMasivo(azdy, zCampos, zTablas, zWhereLineas, "PLU", False, True, zOrders)
+            Ta.FillMasivo(ComisionPLUTable, zCampos, zTablas, zWhereLineas, "PLU", False, True, zOrders)
 
 
             ' -1 marks an empty list. The first entry is created with a plain ReDim, and later
@@ -182,7 +184,7 @@ Partial Public Class SalesReports3
             Dim zPLUs() As Decimal = Nothing
             Dim zDescrPLUs() As String = Nothing
 
-            For Each zDtsPLUs In azdy
+            For Each zDtsPLUs In ComisionPLUTable
                 ' Only base lines (PLU_Aux_Combinado <= 0) start a new entry, and consecutive rows
                 ' with the same PLU are collapsed into one.
                 If zDtsPLUs.PLU <> zPLU Then
@@ -223,7 +225,7 @@ Partial Public Class SalesReports3
                     zHayTotal = False
                     ' The base pass sums only lines without an auxiliary or combined code, for one
                     ' product and one waiter at a time.
-                    Dim zFilasBase() As DataRow = azdy.Select("PLU = " & zPLUs(i) & " AND PLU_Aux_Combinado <= 0 AND Empleado = " & zRowCamarero.Codigo)
+                    Dim zFilasBase() As DataRow = ComisionPLUTable.Select("PLU = " & zPLUs(i) & " AND PLU_Aux_Combinado <= 0 AND Empleado = " & zRowCamarero.Codigo)
 
                     For Each zDtsPLUs In zFilasBase
 
@@ -268,7 +270,7 @@ Partial Public Class SalesReports3
                             zImporteComision = (zTotalPrecioData * zPorComision) / 100
                             ' The first argument is the index in the current pass's list, and it
                             ' starts again at 0 in the auxiliary pass.
-                            azdz.axgx(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
+                            TablaGeneral.axgx(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
 
                         End If
 
@@ -290,7 +292,7 @@ Partial Public Class SalesReports3
             zDescrPLUs = Nothing
 
 
-            For Each zDtsPLUs In azdy
+            For Each zDtsPLUs In ComisionPLUTable
                 ' Only combined lines with a known auxiliary type are taken. Types 1 and 2 get a
                 ' units or grams label, and any other type leaves the description as Nothing.
                 If zDtsPLUs.PLU_Aux_Combinado > 0 AndAlso zDtsPLUs.Tipo_De_Auxiliar > 0 Then
@@ -323,7 +325,7 @@ Partial Public Class SalesReports3
             ' Auxiliary codes that never appear as a base PLU are appended here, so their share is
             ' still commissioned. When the list is still empty, the inner loop does not run and
             ' the code is always added.
-            For Each zDtsPLUs In azdy
+            For Each zDtsPLUs In ComisionPLUTable
                 If zDtsPLUs.PLU_Aux_Combinado > 0 AndAlso zDtsPLUs.Tipo_De_Auxiliar > 0 Then
                     For i As Integer = 0 To zNumPLUs
                         zEncontroPLU = False
@@ -370,7 +372,7 @@ Partial Public Class SalesReports3
                     ' so both roles are matched here. Each row then adds only the share that
                     ' belongs to this code: the base share when it is the row's PLU, the auxiliary
                     ' share otherwise.
-                    Dim zFilasAux() As DataRow = azdy.Select("(PLU = " & zPLUs(i) & " OR PLU_Aux_Combinado = " & zPLUs(i) & ") AND (PLU_Aux_Combinado > 0) AND Empleado = " & zRowCamarero.Codigo)
+                    Dim zFilasAux() As DataRow = ComisionPLUTable.Select("(PLU = " & zPLUs(i) & " OR PLU_Aux_Combinado = " & zPLUs(i) & ") AND (PLU_Aux_Combinado > 0) AND Empleado = " & zRowCamarero.Codigo)
 
                     For Each zDtsPLUs In zFilasAux
                         If zDtsPLUs.PLU = zPLUs(i) Then
@@ -408,7 +410,7 @@ Partial Public Class SalesReports3
 
                         If zProdComision = True And zPorComision > 0 Then
                             zImporteComision = (zTotalPrecioData * zPorComision) / 100
-                            azdz.axgx(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
+                            TablaGeneral.axgx(i, zSQL.FechaMinima, zPLUs(i), zTotalPrecioData, zPorComision, zImporteComision, 0, 0, 0, 0, 0, 0, CInt(zRowCamarero.Codigo), 0, 0, 0, 0, zDescrPLUs(i), zRowCamarero.Nombre, "", "", "", "", "", "", "", "")
 
                         End If
 
@@ -436,7 +438,7 @@ Partial Public Class SalesReports3
 
             AsignarParametro("DescParam", zDescripcion, True)
 
-            EnlazarListado(azdz)
+            EnlazarListado(TablaGeneral)
         End Sub
     End Class
 End Class

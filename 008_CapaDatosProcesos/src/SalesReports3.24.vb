@@ -12,6 +12,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class CommissionDataReport
         Inherits ParameterListing
+        Private GeneralRows As New DsInformes.GeneralDataTable
 
         ''' <summary>
         ''' The header comes first, then one line per row. Totals are kept per Numerico1 only and

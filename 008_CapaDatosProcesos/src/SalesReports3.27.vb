@@ -147,6 +147,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class HourlySalesReport
         Inherits ParameterListing
+        Private DeparPlus_dt As New DsInformes.DeparPlusDataTable
 
         ''' <summary>
         ''' Builds a WHERE clause from the terminal range, list or group, the dates and the shift.

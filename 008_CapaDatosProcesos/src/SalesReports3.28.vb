@@ -1,6 +1,8 @@
 Partial Public Class SalesReports3
     Partial Public Class CashConceptListing
         Inherits ParameterListing
+        Private Tb As New DsInformesDos.DtCajaConceptosDataTable
+        Private ListingTable As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub GenerarDatos()
 

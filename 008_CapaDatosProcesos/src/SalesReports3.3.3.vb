@@ -3,6 +3,8 @@ Imports CapaUtil.zClsListado.VarTrabajo
 Partial Public Class SalesReports3
     Partial Public Class TerminalInvoiceListing
         Inherits ParameterListing
+        Private Dt As New DsInformesPuente.DtDocCabe1DataTable
+        Private Dt_ResumenIVA As New DsInformes.IvaDataTable
 
         ''' <summary>
         ''' Loads the room-charged hotel documents for the chosen terminals, dates and shift, which

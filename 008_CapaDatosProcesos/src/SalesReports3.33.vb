@@ -7,6 +7,8 @@ Partial Public Class SalesReports3
 
     Public Class DocumentListingPrinter
         Inherits ParameterListing
+        Private TablaDocumentos As New DsDocumentos.Documentos_CabeceraDataTable
+
         ''' <summary>
         ''' Writes the plain-text listing: company header, the selection criteria, one row per
         ''' document, then a totals row. Row and header layouts must change together, or the columns
@@ -105,7 +107,7 @@ Partial Public Class SalesReports3
             Impresion.EscribirTexto(VariablesTrabajo.Ralla)
 
             ' Documents are printed in ascending discount-percentage order.
-            For Each dr In azfy.Select("", "Dto_Pct")
+            For Each dr In TablaDocumentos.Select("", "Dto_Pct")
                 Linea = zFormatStr.sString(dr.Numero_Documento, 18, zFormatStr.TipoAlineado.Izquierda)
                 LineaTotal = zFormatStr.sDecimal(dr.Total_Lineas, zFormatStr.TipoDecimales.TotalLineas, 2, True, False, 7, zFormatStr.TipoAlineado.Derecha)
                 ' In general-discount mode the surcharge and discount columns show percentages,
@@ -176,7 +178,7 @@ Partial Public Class SalesReports3
             Dim DTLineas = New DsDocumentos.Documentos_LineasDataTable
 
 
-            Dim abcMatrizNotas As zInterfazDependienteSet
+            Dim abcMatrizNotas As zMantenimiento
             abcMatrizNotas = New ArticuloMantenimiento(False, False, False, False, False, False, False, False, False, False, False)
 
             Dim abcMatrizCestas As New EmployeeMaintenance(False, False)
@@ -274,7 +276,7 @@ Partial Public Class SalesReports3
             End If
 
             ' Lines are fetched ordered by PLU.
-            Ta.FillMasivo(azfz, "*", StrTablas, StrSQL, "PLU", False, True, "")
+            Ta.FillMasivo(DTLineas, "*", StrTablas, StrSQL, "PLU", False, True, "")
 
             Dim PLUAnt As Decimal = 0
             Dim PLU_Aux_CombinadoAnt As Decimal = 0
@@ -294,7 +296,7 @@ Partial Public Class SalesReports3
             ' Lines are accumulated per (PLU, PLU_Aux_Combinado) pair. In the report row,
             ' Numerico1 is the PLU and Numerico6 the combination code, used as the lookup key.
             ' Numerico2 holds gross, Numerico3 discount, Numerico4 line total and Numerico5 units.
-            For Each drLinea In azfz
+            For Each drLinea In DTLineas
                 PLUAnt = drLinea.PLU
                 PLU_Aux_CombinadoAnt = drLinea.PLU_Aux_Combinado
                 ' Combined items take the description stored on the sale line. Other items take
@@ -307,7 +309,7 @@ Partial Public Class SalesReports3
 
                 ' At most one row should match, since a new row is only added when this lookup
                 ' finds none.
-                rpt_pf = CType(azga.Select("Numerico1 = " & PLUAnt & " AND Numerico6 = " & PLU_Aux_CombinadoAnt), DsInformes.GeneralRow())
+                rpt_pf = CType(TablaGeneral.Select("Numerico1 = " & PLUAnt & " AND Numerico6 = " & PLU_Aux_CombinadoAnt), DsInformes.GeneralRow())
 
                 If rpt_pf.GetUpperBound(0) >= 0 Then
                     Unidades = rpt_pf(0).Numerico5 + drLinea.Unidades
@@ -330,7 +332,7 @@ Partial Public Class SalesReports3
                     PVPUni = drLinea.Unidades * drLinea.Precio
                     PVPUni = PVPUni + drLinea.Suplemento
 
-                    azga.axgx(NumeroNotas, zSQL.FechaMinima, PLUAnt, PVPUni, drLinea.Dto1_Importe, drLinea.Total_Linea, drLinea.Unidades, PLU_Aux_CombinadoAnt, 0, 0, 0, 0, 0, 0, 0, 0, 0, Descripcion, "", "", "", "", "", "", "", "", "")
+                    TablaGeneral.axgx(NumeroNotas, zSQL.FechaMinima, PLUAnt, PVPUni, drLinea.Dto1_Importe, drLinea.Total_Linea, drLinea.Unidades, PLU_Aux_CombinadoAnt, 0, 0, 0, 0, 0, 0, 0, 0, 0, Descripcion, "", "", "", "", "", "", "", "", "")
                 End If
             Next
 
@@ -351,7 +353,7 @@ Partial Public Class SalesReports3
 
             AsignarParametro("DescParam", StrFiltro, True)
 
-            EnlazarListado(azga)
+            EnlazarListado(TablaGeneral)
         End Sub
     End Class
 End Class

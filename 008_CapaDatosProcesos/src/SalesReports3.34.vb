@@ -13,6 +13,8 @@ Partial Public Class SalesReports3
   Partial Public Class DocumentLinesDataLoader
 
     Inherits ParameterListing
+    Private TablaGeneral As New DsInformes.GeneralDataTable
+
     Protected Overrides Sub ImprimirListado(ByVal trabajo As zClsListado.VarTrabajo,
                                                  ByVal configuracion As PrintSettings,
                                                  ByVal impresion As zClsImpresionGeneral)

@@ -5,6 +5,7 @@ Imports CapaDatosProcesos.DsInformesDos
 Partial Public Class SalesReports3
     Public Class MarginReport
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub ImprimirListado(vt As CapaUtil.zClsListado.VarTrabajo, config As PrintSettings, impresion As CapaUtil.zClsImpresionGeneral)
             Dim linea As String
@@ -126,7 +127,7 @@ Partial Public Class SalesReports3
             linea = ""
             ' Sorting by department keeps each department's rows together. The break check below
             ' only compares a row with the one before it.
-            For Each rowD In azgc.Select("", "Numerico5")
+            For Each rowD In TablaGeneral.Select("", "Numerico5")
                 ' Zero means no department has been printed yet. A department code of 0 leaves it
                 ' at 0, so the header prints again for every such row.
                 If tunid5Tmp = 0 Then
@@ -234,6 +235,7 @@ End Class
 Partial Public Class SalesReports3
     Public Class CommissionsListReport
         Inherits ParameterListing
+        Private TablaComisiones As New DsInformes.ComisionesDataTable
 
         ''' <summary>
         ''' Builds one output row per agent and PLU, with summed sales and units and the rate picked
@@ -402,7 +404,7 @@ Partial Public Class SalesReports3
                     Next
                     ' NumVeces numbers output rows in sequence across all agents, starting at 1.
                     NumVeces = NumVeces + 1
-                    azgd.axjo(NumVeces, vComisionamostrar(i), vNombrecomercial(i), "", 0, vDescripcionarticulo(j), vDescriRecortada(j), TotalVenta, vPorcentajecomisionDescri(j), TotalUnidades, 0, 0)
+                    TablaComisiones.axjo(NumVeces, vComisionamostrar(i), vNombrecomercial(i), "", 0, vDescripcionarticulo(j), vDescriRecortada(j), TotalVenta, vPorcentajecomisionDescri(j), TotalUnidades, 0, 0)
                     ' The sums reset for each pair, so each output row carries only its own PLU's
                     ' figures.
                     TotalVenta = 0
@@ -417,7 +419,7 @@ Partial Public Class SalesReports3
                 jDescripcionarticulo = -1
             Next
 
-            MyBase.EnlazarListado(azgd)
+            MyBase.EnlazarListado(TablaComisiones)
 
         End Sub
     End Class

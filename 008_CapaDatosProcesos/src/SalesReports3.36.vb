@@ -3,6 +3,8 @@ Imports CapaUtil
 
 Partial Public Class SalesReports3
     Partial Public Class SalesListingReport : Inherits ParameterListing
+        Private TablaVentas As New CapaDatos.DsDocumentos.VistaVentasTpvTycDataTable
+        Private TablaListado As New CapaDatos.DsDocumentos.VistaVentasTpvTycDataTable
 
 #Region "Ventas Por Terminal Y Codigo De Accion"
 
@@ -49,9 +51,9 @@ Partial Public Class SalesReports3
                 End If
             End If
 
-            Me.Ta.FillMasivo(Me.azgi, "*", "VistaVentasTpvTyc", Filtro, "PLU", False, True, "")
+            Me.Ta.FillMasivo(Me.TablaVentas, "*", "VistaVentasTpvTyc", Filtro, "PLU", False, True, "")
 
-            For Each dr In Me.azgi.Rows
+            For Each dr In Me.TablaVentas.Rows
                 ' Fixed-width key: PLU 12345 with codes 1, 20 and 300 gives
                 ' "0000000012345001020300". Keys stay fixed-length and unambiguous only while the
                 ' PLU fits 13 digits and each code fits 3.
@@ -72,7 +74,7 @@ Partial Public Class SalesReports3
             ' Sorting by key puts equal combinations next to each other, so a new entry starts
             ' only when the key changes. Description, codes and PLU come from the first row of
             ' each group.
-            For Each dr In Me.azgi.Select("", "Todas_TyC")
+            For Each dr In Me.TablaVentas.Select("", "Todas_TyC")
                 If dr.Todas_TyC <> ValorAnterior Then
                     ValorAnterior = dr.Todas_TyC : Pos += 1
                     ' The first group allocates the arrays. Later groups grow them by one and keep
@@ -120,16 +122,16 @@ Partial Public Class SalesReports3
             ' Pos is -1 when no rows were loaded, so this loop is skipped and the listing is
             ' empty.
             For P As Integer = 0 To Pos
-                For Each dr In Me.azgi.Select("Todas_TyC = '" & Todas_TyC(P) & "'")
+                For Each dr In Me.TablaVentas.Select("Todas_TyC = '" & Todas_TyC(P) & "'")
                     Unidades += dr.Unidades
                 Next dr
-                Me.azgj.AddVistaVentasTpvTycRow(Art(P), Unidades, ArticuloDescripcion(P), 0, zSQL.FechaMinima, TyCD1(P), TyCD2(P), TyCD3(P), 0, 0, 0, 0, 0, "")
+                Me.TablaListado.AddVistaVentasTpvTycRow(Art(P), Unidades, ArticuloDescripcion(P), 0, zSQL.FechaMinima, TyCD1(P), TyCD2(P), TyCD3(P), 0, 0, 0, 0, 0, "")
                 ' Reset so each combination's total does not carry into the next.
                 Unidades = 0
             Next
 
 
-            EnlazarListado(Me.azgj)
+            EnlazarListado(Me.TablaListado)
 
         End Sub
 #End Region

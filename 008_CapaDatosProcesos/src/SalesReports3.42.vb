@@ -10,6 +10,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DepartmentSalesReport2
         Inherits ParameterListing
+        Private TablaDeparPlus As New DsInformes.DeparPlusDataTable
 
         '//1.Se introducen los datos en la tabla Temporal de informes. 
         '  Con ello ya tienen que estar filtrados por : Fechas,Subgrupos, etc...

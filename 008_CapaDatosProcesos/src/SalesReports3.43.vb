@@ -10,6 +10,8 @@ Partial Public Class SalesReports3
     ''' <summary>Listado de Ventas por Menú</summary>
     Partial Public Class PackSalesReport
         Inherits ParameterListing
+        Private ClsListado As New DsInformes.DeparPlusDataTable
+        Private ClsTotalListado As New DsInformes.DeparPlusDataTable
 
         Protected Overrides Sub GenerarDatos()
 
@@ -291,6 +293,9 @@ Partial Public Class SalesReports3
     ''' <summary>Listado de Puntos de repartidor</summary>
     Partial Public Class CommissionReport
         Inherits ParameterListing
+        Private Dt As New DsInformes.DtComisiones1DataTable
+        Private RepartidoresL As New CapaDatos.DsRepartidores.RepartidoresDataTable
+        Private ClsListado As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub GenerarDatos()
 

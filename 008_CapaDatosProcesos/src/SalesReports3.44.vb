@@ -118,7 +118,7 @@ Partial Public Class SalesReports3
 
             ' Sorting by terminal keeps each terminal's rows together, and the terminal break
             ' below relies on that. Within a terminal, rows are in Numerico1 order.
-            For Each Linea In TablaGeneral.Select("", "NumericoInt1,Numerico1")
+            For Each Linea In CommissionResultTable2.Select("", "NumericoInt1,Numerico1")
 
                 If Term_Ant = 0 Then
                     Ipg.EscribirTexto(Vt.Ralla)

@@ -12,6 +12,7 @@ Partial Public Class SalesReports3
 
     Public Class HoursByHalfHourReport
         Inherits ParameterListing
+        Private DeparPlus_dt As New DsInformes.DeparPlusDataTable
 
         Protected Overrides Sub GenerarDatos()
             Dim Dr1() As DeparPlusRow
@@ -121,9 +122,9 @@ Partial Public Class SalesReports3
                 End If
 
                 ' The key is the hour with no zero padding followed by "00" or "30". For example,
-                ' 9:30 gives "930" and 13:00 gives "1300". A slot already present in azip has the
+                ' 9:30 gives "930" and 13:00 gives "1300". A slot already present in DeparPlus_dt has the
                 ' new counts added to it and is not duplicated.
-                Dr1 = azip.Select("Cadena1 = '" & cIntervaloHora & "'")
+                Dr1 = DeparPlus_dt.Select("Cadena1 = '" & cIntervaloHora & "'")
 
                 If Dr1.GetUpperBound(0) >= 0 Then
                     ' NumericoInt1 accumulates ticket counts (Operaciones) and Numerico1
@@ -137,7 +138,7 @@ Partial Public Class SalesReports3
                     'Esta intervalo horario no existe, lo grabo
                     nNumeroFila = nNumeroFila + 1
 
-                    azip.axgm(nNumeroFila, zSQL.FechaMinima, drCabeceras.Total_Documento, cIntervaloHora, 0, CInt(drCabeceras.Operaciones), 0, 0, cIntervaloHora, cDescripcionFiltrada, "", 0)
+                    DeparPlus_dt.axgm(nNumeroFila, zSQL.FechaMinima, drCabeceras.Total_Documento, cIntervaloHora, 0, CInt(drCabeceras.Operaciones), 0, 0, cIntervaloHora, cDescripcionFiltrada, "", 0)
                 End If
             Next
 
@@ -157,7 +158,7 @@ Partial Public Class SalesReports3
             ' The filter text goes to the report as DescParam. PrintReport rebuilds the same text
             ' for the ticket.
             AsignarParametro("DescParam", DescFiltro, True)
-            EnlazarListado(Me.azip)
+            EnlazarListado(Me.DeparPlus_dt)
         End Sub
 
         Protected Overrides Sub ImprimirListado(ByVal DatosImp As zClsListado.VarTrabajo, ByVal Ticket As PrintSettings, ByVal Impresion As zClsImpresionGeneral)
@@ -255,8 +256,8 @@ Partial Public Class SalesReports3
             SumaOperaciones = 0
             SumaComensales = 0
             ComensaOper = 0
-            ' Rows print in Numerico2 order, not in the order they were added to azip.
-            For Each dr In azip.Select("", "Numerico2")
+            ' Rows print in Numerico2 order, not in the order they were added to DeparPlus_dt.
+            For Each dr In DeparPlus_dt.Select("", "Numerico2")
                 TextoImp = sString(dr.Cadena2, 5, zFormatStr.TipoAlineado.Izquierda)
                 TotalOper = sInteger(dr.NumericoInt1, True, 5, zFormatStr.TipoAlineado.Derecha)
                 TotalComens = sInteger(CInt(dr.Numerico1), True, 5, zFormatStr.TipoAlineado.Derecha)

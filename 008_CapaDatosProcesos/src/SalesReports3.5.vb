@@ -160,9 +160,9 @@ Partial Public Class SalesReports3
     End Class
 
     Partial Class DepartmentDataSource
-        Private ReportRowSource As New DsInformes.DeparPlusDataTable
 
         Inherits ParameterListing
+        Private ReportRowSource As New DsInformes.DeparPlusDataTable
 
         Protected Overrides Sub GenerarDatos()
             Dim IvaIncluido As Boolean

@@ -3,6 +3,10 @@ Imports CapaDatos
 Partial Public Class SalesReports3
     Partial Public Class DailyVatSummaryReport
         Inherits ParameterListing
+        Private SelectedSerie As String = ""
+        Private DocumentHeaders As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+        Private GeneralTable As New DsInformes.GeneralDataTable
+        Private IvaTable As New DsInformes.IvaDataTable
 
         ''' <summary>
         ''' Builds two tables for the listing: one row per day, series and VAT rate in GeneralTable,

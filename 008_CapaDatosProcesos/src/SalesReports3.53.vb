@@ -3,6 +3,7 @@ Imports CapaUtil.zClsListado.VarTrabajo
 Partial Public Class SalesReports3
     Partial Public Class DocumentListingReport
         Inherits ParameterListing
+        Private Dt_DocumentosCabecera As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
 
         ''' <summary>
         ''' Prints the company header, the date range and shift, then every document grouped by

@@ -67,7 +67,7 @@ Partial Public Class SalesReports3
             ' invoices print again under every repeated entry.
             dNumTerminales = -1
             dTerminalImprimir = -1
-            For Each rData In Me.dtDocCabe1
+            For Each rData In Me.Dt
                 If rData.Terminal <> dTerminalImprimir Then
                     dTerminalImprimir = rData.Terminal
                     dNumTerminales = dNumTerminales + 1
@@ -110,7 +110,7 @@ Partial Public Class SalesReports3
 
                 pImp.EscribirTexto(Traduc(5032) & "                " & Traduc(4068) & "   " & NombreImpuesto & "     " & Traduc(3777) & " R HAB.")
                 pImp.EscribirTexto(pVar.Ralla)
-                For Each rData In Me.dtDocCabe1
+                For Each rData In Me.Dt
                     If rData.Terminal = Terminales(I) Then
 
                         ' dFecha is not reset per terminal, so a date line appears only when the
@@ -161,7 +161,7 @@ Partial Public Class SalesReports3
                 pImp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto)
                 ' Only breakdown rows for the current terminal are printed, and the rest of dtIva
                 ' is ignored here.
-                For Each rEmp In Me.dtIva
+                For Each rEmp In Me.Dt_ResumenIVA
                     If rEmp.Terminal = Terminales(I) Then
                         sCol1 = zFormatStr.sDecimal(rEmp.Numerico1, 5, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                         sCol2 = zFormatStr.sDecimal(rEmp.Numerico2, 6, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)

@@ -5,6 +5,8 @@ Imports Traducs.Traducs
 Partial Public Class SalesReports3
     Partial Public Class BillingListingReport
         Inherits ParameterListing
+        Private DtDocCabe1 As New DsInformesPuente.DtDocCabe1DataTable
+        Private DtIva As New DsInformes.IvaDataTable
 
         Protected Overrides Sub GenerarDatos()
             ' Sub generar datos

@@ -11,9 +11,9 @@ Partial Public Class SalesReports3
     ''' percentage of the grand total.
     ''' </summary>
     Public Class DepartmentDataLoader
-        Private DeparPlusTable As New DsInformes.DeparPlusDataTable
 
         Inherits ParameterListing
+        Private DeparPlusTable As New DsInformes.DeparPlusDataTable
 
 
         Protected Overrides Sub GenerarDatos()

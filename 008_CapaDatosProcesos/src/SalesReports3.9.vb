@@ -8,6 +8,9 @@ Partial Public Class SalesReports3
 
 
         Inherits ParameterListing
+        Private dtDocumentos As New DsInformesPuente.DtDocCabe2DataTable
+        Private dtInformePropinas As New DsInformes.FpDataTable
+        Private dtCajaLineas As New DsCaja.Caja_LineasDataTable
 
         ''' <summary>
         ''' Builds the tip listing from two sources: document headers with a nonzero tip, and cash

@@ -18,10 +18,12 @@ Partial Public Class SalesReports3
 
     Partial Public Class EmployeeSalesReport
         Inherits ParameterListing
+        Private DtPersonal As New DsInformes.DtPersonalDataTable
+        Private TablaGeneral As New DsInformes.GeneralDataTable
 
         ''' <summary>
         ''' Collects staff consumption lines summed per product and employee, merges them by
-        ''' employee and product key into azbo, and binds azbo to the report.
+        ''' employee and product key into TablaGeneral, and binds TablaGeneral to the report.
         ''' </summary>
         Protected Overrides Sub GenerarDatos()
             Dim RowD As DsInformes.GeneralRow()
@@ -152,7 +154,7 @@ Partial Public Class SalesReports3
                     "Documentos_Lineas.Descripcion, " +
                     "Camareros.Nombre"
 
-            DirectCast(Me, CapaUtil.zClsListado).Ta.FillMasivo(azbn, cabecera, joinD, Where, "Empleado", False, True, lineas)
+            DirectCast(Me, CapaUtil.zClsListado).Ta.FillMasivo(DtPersonal, cabecera, joinD, Where, "Empleado", False, True, lineas)
 
             Dim PLU_ant, Empl_ant, Num_Prop_Ant, PLU_Aux_Combinado_Ant As Decimal
             Dim NumLin As Integer
@@ -168,7 +170,7 @@ Partial Public Class SalesReports3
             Desc_PLU_Ant = ""
             PMC = 0
 
-            For Each RowT In azbn
+            For Each RowT In DtPersonal
                 PLU_ant = RowT.PLU
                 Empl_ant = RowT.Empleado
                 PLU_Aux_Combinado_Ant = RowT.PLU_Aux_Combinado
@@ -176,7 +178,7 @@ Partial Public Class SalesReports3
 
                 ' Query rows that differ only in Descripcion or Nombre share this key and merge
                 ' into one report row, which keeps the first row's description and name.
-                RowD = azbo.Select("Numerico5 = " & PLU_ant & " AND Numerico1 = " & Empl_ant & " AND Numerico6 = " & PLU_Aux_Combinado_Ant & " AND Numerico7 = " & Num_Prop_Ant)
+                RowD = TablaGeneral.Select("Numerico5 = " & PLU_ant & " AND Numerico1 = " & Empl_ant & " AND Numerico6 = " & PLU_Aux_Combinado_Ant & " AND Numerico7 = " & Num_Prop_Ant)
                 Dim Unid_Ant, Tot_Ant, Tot_Ant_con_Dto, Precio_Unit_Ant As Decimal
                 ' An empty match array has an upper bound of -1, so this branch runs only when the
                 ' key already has a row.
@@ -226,7 +228,7 @@ Partial Public Class SalesReports3
                         Desc_PLU_Ant = ""
                     End If
 
-                    azbo.axgx(NumLin, zSQL.FechaMinima(), RowT.Empleado, RowT.Unidades, Tot_Ant_con_Dto, Precio_Unit_Ant, PLU_ant,
+                    TablaGeneral.axgx(NumLin, zSQL.FechaMinima(), RowT.Empleado, RowT.Unidades, Tot_Ant_con_Dto, Precio_Unit_Ant, PLU_ant,
                                PLU_Aux_Combinado_Ant, Num_Prop_Ant, PMC, 0, 0, 0, 0, 0, 0, 0,
                                Nom_Emp_Ant, Desc_PLU_Ant, " ", " ", " ", " ", " ", " ", " ", " ")
                 End If
@@ -249,7 +251,7 @@ Partial Public Class SalesReports3
 
             ' The bound report receives the same filter text that PrintReportBody prints.
             AsignarParametro("DescParam", DescripFiltro, True)
-            EnlazarListado(azbo)
+            EnlazarListado(TablaGeneral)
 
         End Sub
 
@@ -356,7 +358,7 @@ Partial Public Class SalesReports3
 
             ' Sorting by Numerico1 keeps each employee's rows together, and the break test below
             ' depends on that.
-            For Each RowD In azbo.Select("", "Numerico1")
+            For Each RowD In TablaGeneral.Select("", "Numerico1")
                 ' For a Decimal, Nothing is 0, so a previous code of 0 reads the same as no
                 ' previous employee.
                 If EmpleadoAnterior = Nothing Or RowD.Numerico1 <> EmpleadoAnterior Then

@@ -8,6 +8,9 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class VatSummaryReport2
         Inherits ParameterListing
+        Private DsTrabajo As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+        Private TablaGeneral As New DsInformes.GeneralDataTable
+        Private TablaIva As New DsInformes.IvaDataTable
 
 
         ''' <summary>

@@ -7,11 +7,12 @@ Imports Traducs.Traducs
 Public Class SalesReports3
 
 ''' <summary>
-''' Builds one row per hour, PLU and auxiliary PLU in azes, then prints them as a ticket-width
+''' Builds one row per hour, PLU and auxiliary PLU in TablaGeneral, then prints them as a ticket-width
 ''' listing with unit and amount totals.
 ''' </summary>
 Public Class HourlyPluPrintReport
 Inherits ParameterListing
+    Private TablaGeneral As New DsInformes.GeneralDataTable
 
     ''' <summary>
     ''' The selection and merge steps here are repeated in GroupedReportPrinter; a change to one
@@ -249,7 +250,7 @@ Inherits ParameterListing
                 '_______________
                 ' Voy a registrar una nueva línea:
 
-                CliVoz = azes.Select("Numerico5 = " & hh & " AND Numerico3 = " & wCodPlu & " AND Numerico4 = " & wPlu_Aux)
+                CliVoz = TablaGeneral.Select("Numerico5 = " & hh & " AND Numerico3 = " & wCodPlu & " AND Numerico4 = " & wPlu_Aux)
 
                 ' Rows are merged on hour, PLU and auxiliary PLU, and only the first row seen
                 ' supplies the description. The filter above and the reads in PrintReport give the
@@ -265,7 +266,7 @@ Inherits ParameterListing
                     ' nReg counts only new rows, so the ids run 1, 2, 3… with no gaps, whatever
                     ' the number of merged rows.
                     nReg = nReg + 1
-                    azes.axgx(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
+                    TablaGeneral.axgx(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
                               0, 0, 0, 0, 0, 0, 0, 0, 0, wDescripcion, "", "", "", "", "", "", "", "", "")
                 End If
             End If
@@ -296,12 +297,12 @@ Inherits ParameterListing
         '_____________________________________________________________________________________
         ' if there are "subreports" to link, do it before EnlazarListado 
 
-        EnlazarListado(azes)
+        EnlazarListado(TablaGeneral)
 
     End Sub
 
     ''' <summary>
-    ''' Prints the rows left in azes by GenerarDatos. Only the row layout and column widths are tied
+    ''' Prints the rows left in TablaGeneral by GenerarDatos. Only the row layout and column widths are tied
     ''' to Ancho; the header and total lines use their own widths.
     ''' </summary>
     Protected Overrides Sub ImprimirListado(TLin As zClsListado.VarTrabajo,
@@ -435,7 +436,7 @@ Inherits ParameterListing
         ' combinar los pluauxiliares (sea comb que sea)
 
 
-        For Each CliVoz In azes.Select("", "Numerico5,Numerico3")
+        For Each CliVoz In TablaGeneral.Select("", "Numerico5,Numerico3")
             ' wPlu holds the previous row's hour, not a PLU. The "hour-hp" label, such as "13-14",
             ' is printed only when the hour differs from the row before, starting from 0. The
             ' other rows get five spaces so the columns stay aligned.
@@ -493,11 +494,12 @@ Inherits ParameterListing
 End Class
 
 ''' <summary>
-''' Same selection and merge as HourlyPluPrintReport, written into azet and linked without a
+''' Same selection and merge as HourlyPluPrintReport, written into General_dt and linked without a
 ''' PrintReport override of its own. Keep both copies in step.
 ''' </summary>
 Partial Public Class GroupedReportPrinter
 Inherits ParameterListing
+    Private General_dt As New DsInformes.GeneralDataTable
 
     ''' <summary>
     ''' Any change to the WHERE, joins or Grupo must match HourlyPluPrintReport.GenerarDatos.
@@ -715,7 +717,7 @@ Inherits ParameterListing
                 '_______________
                 ' Voy a registrar una nueva línea:
 
-                CliVoz = azet.Select("Numerico3 = " & wCodPlu & " AND Numerico4 = " & wPlu_Aux & " AND Numerico5 = " & hh)
+                CliVoz = General_dt.Select("Numerico3 = " & wCodPlu & " AND Numerico4 = " & wPlu_Aux & " AND Numerico5 = " & hh)
 
                 ' The condition order differs from HourlyPluPrintReport, but it matches on the
                 ' same three fields. Numerico1 accumulates the amount and Numerico2 the units.
@@ -726,7 +728,7 @@ Inherits ParameterListing
                     CliVoz(0).Numerico2 = wUnidades
                 Else
                     nReg = nReg + 1
-                    azet.axgx(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
+                    General_dt.axgx(nReg, zSQL.FechaMinima(), rrDg.Total_Con_Rec_Dto, rrDg.Unidades, wCodPlu, wPlu_Aux, hh, hp,
                               0, 0, 0, 0, 0, 0, 0, 0, 0, wDescripcion, "", "", "", "", "", "", "", "", "")
                 End If
             End If
@@ -750,13 +752,13 @@ Inherits ParameterListing
 
         End If
 
-        ' DescParam must be set before EnlazarListado links azet.
+        ' DescParam must be set before EnlazarListado links General_dt.
         AsignarParametro("DescParam", DF3, True)
 
         '_____________________________________________________________________________________
         ' if there are "subreports" to link, do it before EnlazarListado 
 
-        EnlazarListado(azet)
+        EnlazarListado(General_dt)
 
     End Sub
 
