@@ -22,7 +22,7 @@ Public Class AppState
 
     Public Shared IsOnline As Boolean
 
-    Public Shared Printer As DecimalLabelMapB
+    Public Shared Printer As Object
 
 #End Region
 

@@ -13,6 +13,12 @@ Public Class SalesReports
     ''' </summary>
     Public Class DepartmentSalesReport
         Inherits ParameterListing
+        ''' <summary>The terminal option of the listing: T a range of terminals, L a list.</summary>
+        Private ReadOnly Property OpcionListar As String
+            Get
+                Return CStr(Parametro("OpcionListar"))
+            End Get
+        End Property
 
         Protected Overrides Sub GenerarDatos()
             Dim tDW1 As New DsDocumentos.Documentos_LineasDataTable
@@ -38,12 +44,12 @@ Public Class SalesReports
             Dim TTiempoDesc As String = ""
 
             'Filtra las lineas de tipo 1 => Venta o devolución
-            If asao = "T" Then
+            If OpcionListar = "T" Then
                 QueryBase = "(Tipo = 1 OR Tipo = 6) AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal") & " AND Departamento > = " & ParametroSQL("DeparInicial") & " AND Departamento <= " & ParametroSQL("DeparFinal")
             End If
 
             Dim QueryTerm As String
-            If asao = "L" Then
+            If OpcionListar = "L" Then
                 QueryTerm = ""
                 QueryTerm = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 ' When akcu yields only empty parentheses, the filter falls back to Terminal = 0
@@ -198,7 +204,7 @@ Public Class SalesReports
                     ' In "L" mode TCBID comes from akdy of the terminal and TTiempo2 keeps the
                     ' terminal number. In "T" mode TCBID is the terminal itself and TTiempo2 is 0,
                     ' so the lookup below must use the field that matches the mode.
-                    If asao = "L" Then
+                    If OpcionListar = "L" Then
                         TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
                         TUANT = LocalNameResolver.aipq(TCBID)
                         TTiempo2 = TTer(PLUr1)
@@ -210,7 +216,7 @@ Public Class SalesReports
                         TTiempoDesc = ""
                     End If
                     'Terminales
-                    If asao = "T" Then
+                    If OpcionListar = "T" Then
                         TEFPQ = TEFP.Select("Codigo = " & TDep(PLUr2) & " AND NumericoInt3 = " & TCBID)
                     Else
                         TEFPQ = TEFP.Select("Codigo = " & TDep(PLUr2) & " AND NumericoInt1 = " & TTiempo2)
@@ -235,7 +241,7 @@ Public Class SalesReports
             Next
 
             AsignarParametro("Titulo", TituloListado, True)
-            AsignarParametro("Tipo", asao, True)
+            AsignarParametro("Tipo", OpcionListar, True)
             EnlazarListado(TEFP)
 
         End Sub
@@ -248,6 +254,26 @@ Public Class SalesReports
     ''' </summary>
     Public Class ProductSalesReport
         Inherits ParameterListing
+        ''' <summary>The terminal option of the listing: T a range of terminals, L a list.</summary>
+        Private ReadOnly Property OpcionListar As String
+            Get
+                Return CStr(Parametro("OpcionListar"))
+            End Get
+        End Property
+
+        ''' <summary>
+        ''' The PLU range of the listing as a condition for the lines, led by a space.
+        ''' </summary>
+        Private Function FiltroPlu() As String
+            Return " PLU >= " & ParametroSQL("PluInicial") & " AND PLU <= " & ParametroSQL("PluFinal")
+        End Function
+
+        ''' <summary>
+        ''' True when a PLU lies inside the listing's range.
+        ''' </summary>
+        Private Function FiltroPlu(ByVal PLU As Decimal) As Boolean
+            Return PLU >= ParametroDec("PluInicial") AndAlso PLU <= ParametroDec("PluFinal")
+        End Function
 
         Protected Overrides Sub GenerarDatos()
             Dim tDW1 As New DsDocumentos.Documentos_LineasDataTable
@@ -266,17 +292,17 @@ Public Class SalesReports
             TTiempo2 = 0
             Dim TTiempoDesc As String = ""
 
-            ' TQGF is appended straight after "AND", so the text returned by asas must begin with
+            ' TQGF is appended straight after "AND", so the text returned by FiltroPlu must begin with
             ' a space.
-            TQGF = asas()
+            TQGF = FiltroPlu()
 
-            If asap = "T" Then
+            If OpcionListar = "T" Then
                 QueryBase = "(Tipo = 1 OR Tipo = 6) AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal") & " AND" & TQGF
             End If
 
             Dim TEFPQ() As DsInformes.FpRow
             Dim QueryTerm As String
-            If asap = "L" Then
+            If OpcionListar = "L" Then
                 QueryTerm = ""
                 QueryTerm = TerminalMaintenanceValidator.akcu(ParametroDec("TerminalInicial"), ParametroDec("TerminalFinal"), "")
                 If QueryTerm.Trim = "()" Then
@@ -315,9 +341,9 @@ Public Class SalesReports
                 TCantPLU = -1
                 TUCantPLU = -1
                 For Each TDWquery1 In tDW1.Select("Terminal = " & TTer(PLUr1), "PLU") 'Recorre todos los PLU
-                    ' Combined lines are skipped here and only PLUs accepted by asas are listed.
+                    ' Combined lines are skipped here and only PLUs accepted by FiltroPlu are listed.
                     ' Sorting by PLU lets the last-value check keep each PLU once.
-                    If TDWquery1.PLU <> TUCantPLU AndAlso TDWquery1.PLU_Aux_Combinado <= 0 AndAlso asas(TDWquery1.PLU) Then 'Verifica que el numero del PLU no este ya asignado
+                    If TDWquery1.PLU <> TUCantPLU AndAlso TDWquery1.PLU_Aux_Combinado <= 0 AndAlso FiltroPlu(TDWquery1.PLU) Then 'Verifica que el numero del PLU no este ya asignado
                         TUCantPLU = TDWquery1.PLU 'Asigna el numero del PLU si no este ya asignado
                         TCantPLU = TCantPLU + 1 'Enumera cada uno de los PLU
                         If TCantPLU = 0 Then 'Verifica si el primer numero de orden 
@@ -340,7 +366,7 @@ Public Class SalesReports
                             TUNd = TUNd + TDWquery1.Unidades
                         End If
                     Next
-                    If asap = "L" Then
+                    If OpcionListar = "L" Then
                         TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
                         TUANT = LocalNameResolver.aipq(TCBID)
                         TTiempo2 = TTer(PLUr1)
@@ -351,7 +377,7 @@ Public Class SalesReports
                         TTiempo2 = 0
                         TTiempoDesc = ""
                     End If
-                    If asap = "T" Then
+                    If OpcionListar = "T" Then
                         TEFPQ = TEFP.Select("Codigo = " & TPLU(PLUr2) & " AND NumericoInt3 = " & TCBID)
                     Else
                         ' In "L" mode the lookup key is the terminal number held in TTiempo2; in
@@ -377,7 +403,7 @@ Public Class SalesReports
                 TArt = Nothing
                 ' The combined pass lists base PLUs first, labelled from Descripcion_Base.
                 For Each TDWquery1 In tDW1.Select("Terminal = " & TTer(PLUr1), "PLU") 'Recorre todos los PLU
-                    If TDWquery1.PLU <> TUCantPLU AndAlso TDWquery1.PLU_Aux_Combinado > 0 AndAlso asas(TDWquery1.PLU) Then 'Verifica que el numero del PLU no este ya asignado
+                    If TDWquery1.PLU <> TUCantPLU AndAlso TDWquery1.PLU_Aux_Combinado > 0 AndAlso FiltroPlu(TDWquery1.PLU) Then 'Verifica que el numero del PLU no este ya asignado
                         TUCantPLU = TDWquery1.PLU 'Asigna el numero del PLU si no este ya asignado
                         TCantPLU = TCantPLU + 1 'Enumera cada uno de los PLU
                         If TCantPLU = 0 Then 'Verifica si el primer numero de orden 
@@ -395,7 +421,7 @@ Public Class SalesReports
                 ' Auxiliary PLUs are added only if they are not already listed as a base PLU, so a
                 ' product appearing on both sides is totalled once.
                 For Each TDWquery1 In tDW1.Select("Terminal = " & TTer(PLUr1), "PLU_Aux_Combinado")
-                    If TDWquery1.PLU_Aux_Combinado > 0 AndAlso asas(TDWquery1.PLU_Aux_Combinado) Then 'Verifica que el numero del PLU no este ya asignado
+                    If TDWquery1.PLU_Aux_Combinado > 0 AndAlso FiltroPlu(TDWquery1.PLU_Aux_Combinado) Then 'Verifica que el numero del PLU no este ya asignado
                         For PLUr2 As Integer = 0 To TCantPLU
                             TBlockArt = False
                             If TPLU(PLUr2) = TDWquery1.PLU_Aux_Combinado Then
@@ -436,7 +462,7 @@ Public Class SalesReports
                         End If
                     Next
                     'Sweden
-                    If asap = "L" Then
+                    If OpcionListar = "L" Then
                         TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
                         TUANT = LocalNameResolver.aipq(TCBID)
                         TTiempo2 = TTer(PLUr1)
@@ -448,7 +474,7 @@ Public Class SalesReports
                         TTiempoDesc = ""
                     End If
                     'Terminales
-                    If asap = "T" Then
+                    If OpcionListar = "T" Then
                         TEFPQ = TEFP.Select("Codigo = " & TPLU(PLUr2) & " AND NumericoInt3 = " & TCBID)
                     Else
                         TEFPQ = TEFP.Select("Codigo = " & TPLU(PLUr2) & " AND Numerico3 = " & TTiempo2)
@@ -469,7 +495,7 @@ Public Class SalesReports
 
 
             AsignarParametro("Titulo", TituloListado, True)
-            AsignarParametro("Tipo", asap, True)
+            AsignarParametro("Tipo", OpcionListar, True)
             EnlazarListado(TEFP)
 
         End Sub

@@ -4,12 +4,18 @@ Imports CapaUtil
 Partial Public Class SalesReports
 
     ''' <summary>
-    ''' Fills a per-department table for each terminal (asan "T") or terminal list (asan "L"), with
+    ''' Fills a per-department table for each terminal (OpcionListar "T") or terminal list (OpcionListar "L"), with
     ''' the chosen period beside the same dates one year earlier. It also fills an hourly sublist of
     ''' bar (Tipo 1) and table (Tipo 6) tickets for both periods.
     ''' </summary>
     Public Class DepartmentHourlySalesReport
         Inherits ParameterListing
+        ''' <summary>The terminal option of the listing: T a range of terminals, L a list.</summary>
+        Private ReadOnly Property OpcionListar As String
+            Get
+                Return CStr(Parametro("OpcionListar"))
+            End Get
+        End Property
 
         Protected Overrides Sub GenerarDatos()
 
@@ -83,14 +89,14 @@ Partial Public Class SalesReports
             fechaHastaB = "'" & hastafa.Year & cmes & cdia & "'"
 
             filtro = ""
-            ' Only "T" and "L" set a filter. Any other asan value leaves filtro as "".
-            Select Case asan
+            ' Only "T" and "L" set a filter. Any other OpcionListar value leaves filtro as "".
+            Select Case OpcionListar
                 Case "T"
 
                     filtro = "(Tipo = 1 OR Tipo = 6) AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal") & " AND Departamento > = " & ParametroSQL("DeparInicial") & " AND Departamento <= " & ParametroSQL("DeparFinal")
 
             End Select
-            Select Case asan
+            Select Case OpcionListar
                 Case "L"
                     Dim terminales As String
                     terminales = ""
@@ -105,7 +111,7 @@ Partial Public Class SalesReports
             adaptador.FillMasivo(lineasPer1, "*", "Documentos_Lineas", filtro, "Departamento", False, True, "")
 
 
-            Select Case asan
+            Select Case OpcionListar
                 Case "T"
 
                     ' Same filter as period one, but with the year-earlier date literals in place
@@ -113,7 +119,7 @@ Partial Public Class SalesReports
                     filtro = "(Tipo = 1 OR Tipo = 6) AND Terminal >= " & ParametroSQL("TerminalInicial") & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Fecha >= " & fechaDesdeB & " AND Fecha <= " & fechaHastaB & " AND Departamento > = " & ParametroSQL("DeparInicial") & " AND Departamento <= " & ParametroSQL("DeparFinal")
 
             End Select
-            Select Case asan
+            Select Case OpcionListar
                 Case "L"
                     Dim terminales As String
                     terminales = ""
@@ -258,7 +264,7 @@ Partial Public Class SalesReports
                     Next
                     ' For "L", perio0 is the akdy result for the terminal and is the grouping key.
                     ' For "T", the key is the terminal itself.
-                    If asan = "L" Then
+                    If OpcionListar = "L" Then
                         perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
                         perio1 = LocalNameResolver.aipq(perio0)
                         perio2 = tics(llin)
@@ -294,11 +300,11 @@ Partial Public Class SalesReports
 
                 ' Headers are filtered by terminal and dates only, with no department range, so
                 ' the hourly and bar/table figures cover all departments of the terminal.
-                If asan = "T" Then
+                If OpcionListar = "T" Then
                     filtro = "(Tipo = 1 OR Tipo = 6) AND Terminal = " & tics(llin) & " AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")
                 End If
 
-                If asan = "L" Then
+                If OpcionListar = "L" Then
                     filtro = "(Tipo = 1 OR Tipo = 6) AND Terminal = " & tics(llin) & " AND Fecha >= " & ParametroSQL("FechaInicial") & " AND Fecha <= " & ParametroSQL("FechaFinal")
                 End If
                 adaptador.FillMasivo(cabPer1, "*", "Documentos_Cabecera", filtro, "Hora_Cierre", False, True, "")
@@ -342,7 +348,7 @@ Partial Public Class SalesReports
                         numMesa += 1
                     End If
 
-                    If asan = "L" Then
+                    If OpcionListar = "L" Then
                         perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
                         perio1 = LocalNameResolver.aipq(perio0)
                         perio2 = tics(llin)
@@ -356,7 +362,7 @@ Partial Public Class SalesReports
 
                     ' For "L", hourly slots are keyed by the terminal (Codigo). For "T", they are
                     ' keyed by NumericoInt3. Slot plus key identifies a row.
-                    If asan = "L" Then
+                    If OpcionListar = "L" Then
                         paradep = tablaHoras.Select("Cadena1 = '" & franja & "' AND Codigo = " & perio2)
                     Else
                         paradep = tablaHoras.Select("Cadena1 = '" & franja & "' AND NumericoInt3 = " & perio0)
@@ -379,10 +385,10 @@ Partial Public Class SalesReports
                 Next
 
 
-                If asan = "T" Then
+                If OpcionListar = "T" Then
                     filtro = "(Tipo = 1 OR Tipo = 6) AND Terminal = " & tics(llin) & " AND Terminal <= " & ParametroSQL("TerminalFinal") & " AND Fecha >= " & fechaDesdeB & " AND Fecha <= " & fechaHastaB
                 End If
-                If asan = "L" Then
+                If OpcionListar = "L" Then
                     filtro = "(Tipo = 1 OR Tipo = 6) AND Terminal = " & tics(llin) & " AND Fecha >= " & fechaDesdeB & " AND Fecha <= " & fechaHastaB
                 End If
                 adaptador.FillMasivo(cabPer2, "*", "Documentos_Cabecera", filtro, "Hora_Cierre", False, True, "")
@@ -424,7 +430,7 @@ Partial Public Class SalesReports
                         numMesa2 += 1
                     End If
 
-                    If asan = "L" Then
+                    If OpcionListar = "L" Then
                         perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
                         perio1 = LocalNameResolver.aipq(perio0)
                         perio2 = tics(llin)
@@ -434,7 +440,7 @@ Partial Public Class SalesReports
                         perio1 = TerminalMaintenanceValidator.akeb(perio0)
                     End If
 
-                    If asan = "L" Then
+                    If OpcionListar = "L" Then
                         paradep = tablaHoras.Select("Cadena1 = '" & franja & "' AND Codigo = " & perio2)
                     Else
                         paradep = tablaHoras.Select("Cadena1 = '" & franja & "' AND NumericoInt3 = " & perio0)
@@ -471,7 +477,7 @@ Partial Public Class SalesReports
             AsignarParametro("TotalTicMesa2", totMesa2, True)
             AsignarParametro("NumTicBarra2", numBarra2, True)
             AsignarParametro("NumTicMesa2", numMesa2, True)
-            AsignarParametro("Tipo", asan, True)
+            AsignarParametro("Tipo", OpcionListar, True)
             ' The department table is the main report data. The hourly table feeds the "xHoras"
             ' subreport.
             EnlazarListado(tablaDepar)

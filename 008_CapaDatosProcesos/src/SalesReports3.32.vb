@@ -4,6 +4,7 @@ Partial Public Class SalesReports3
 
     Public Class DepartmentSalesReport
         Inherits ParameterListing
+        Private dtListado As New DsInformes.DeparPlusDataTable
 
 
         ''' <summary>

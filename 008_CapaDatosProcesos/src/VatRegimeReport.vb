@@ -4,6 +4,76 @@ Partial Public Class SalesReports
         Inherits ParameterListing
 
         ''' <summary>
+        ''' Totals of one VAT rate: the general regime, the equivalence surcharge regime (RE) and
+        ''' both together; Base_Exenta holds the base of the 0% rate.
+        ''' </summary>
+        Public Class TaxGroupTotals
+            Public Porcentaje_IVA As Decimal
+            Public Porcentaje_Recargo As Decimal
+            Public Base_General As Decimal
+            Public Cuota_IVA_General As Decimal
+            Public Cuota_Recargo_General As Decimal
+            Public Total_General As Decimal
+            Public Base_RE As Decimal
+            Public Cuota_IVA_RE As Decimal
+            Public Cuota_Recargo_RE As Decimal
+            Public Total_RE As Decimal
+            Public Base_Total As Decimal
+            Public Cuota_IVA_Total As Decimal
+            Public Cuota_Recargo_Total As Decimal
+            Public Importe_Total As Decimal
+            Public Base_Exenta As Decimal
+        End Class
+
+        ''' <summary>
+        ''' Adds up the sales invoices of the series and date range per VAT rate. A slot with a
+        ''' surcharge rate counts in the RE regime, any other in the general one.
+        ''' </summary>
+        Private Sub getReembolsosPorIVA(ByVal Grupos As Dictionary(Of Decimal, TaxGroupTotals), ByVal SerieInicial As String, ByVal SerieFinal As String, ByVal FechaInicial As Date, ByVal FechaFinal As Date)
+            Dim Facturas As New DataTable
+            Ta.FillConParametros(Facturas, "*", "FacturasVenta_Cabecera", "Serie >= @SerieInicial AND Serie <= @SerieFinal AND Fecha_Factura >= @FechaInicial AND Fecha_Factura <= @FechaFinal",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@SerieInicial", SerieInicial), New SqlClient.SqlParameter("@SerieFinal", SerieFinal),
+                                                                           New SqlClient.SqlParameter("@FechaInicial", FechaInicial), New SqlClient.SqlParameter("@FechaFinal", FechaFinal)})
+            For Each Factura As DataRow In Facturas.Rows
+                For n As Integer = 1 To 5
+                    Dim Base As Decimal = Valor(Factura, "Base" & n)
+                    If Base = 0 Then Continue For
+                    Dim Iva As Decimal = Valor(Factura, "Porcen_Iva" & n)
+                    Dim Cuota As Decimal = Valor(Factura, "Impor_Iva" & n)
+                    Dim Recargo As Decimal = Valor(Factura, "Porcen_Rec" & n)
+                    Dim CuotaRecargo As Decimal = Valor(Factura, "Impor_Rec" & n)
+                    Dim Grupo As TaxGroupTotals = Nothing
+                    If Not Grupos.TryGetValue(Iva, Grupo) Then
+                        Grupo = New TaxGroupTotals
+                        Grupo.Porcentaje_IVA = Iva
+                        Grupos.Add(Iva, Grupo)
+                    End If
+                    If Recargo <> 0 Then
+                        Grupo.Porcentaje_Recargo = Recargo
+                        Grupo.Base_RE += Base
+                        Grupo.Cuota_IVA_RE += Cuota
+                        Grupo.Cuota_Recargo_RE += CuotaRecargo
+                        Grupo.Total_RE += Base + Cuota + CuotaRecargo
+                    Else
+                        Grupo.Base_General += Base
+                        Grupo.Cuota_IVA_General += Cuota
+                        Grupo.Total_General += Base + Cuota
+                    End If
+                    Grupo.Base_Total += Base
+                    Grupo.Cuota_IVA_Total += Cuota
+                    Grupo.Cuota_Recargo_Total += CuotaRecargo
+                    Grupo.Importe_Total += Base + Cuota + CuotaRecargo
+                    If Iva = 0 Then Grupo.Base_Exenta += Base
+                Next
+            Next
+        End Sub
+
+        Private Shared Function Valor(ByVal Fila As DataRow, ByVal Columna As String) As Decimal
+            If Not Fila.Table.Columns.Contains(Columna) OrElse IsDBNull(Fila(Columna)) Then Return 0
+            Return CDec(Fila(Columna))
+        End Function
+
+        ''' <summary>
         ''' Lays out four sections, each a heading row followed by detail rows. Row ids start at 1
         ''' for general regime, 101 for equivalence surcharge or simplified, 201 for exempt and 301
         ''' for the grouped total. The last argument gives the section number. The ids stay
