@@ -9435,3 +9435,9 @@ CREATE TABLE [dbo].[Conceptos_Caja] (
     CONSTRAINT [PK_Conceptos_Caja] PRIMARY KEY ([Codigo])
 )
 GO
+CREATE TABLE [dbo].[Locales] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(40) NULL,
+    CONSTRAINT [PK_Locales] PRIMARY KEY ([Codigo])
+)
+GO

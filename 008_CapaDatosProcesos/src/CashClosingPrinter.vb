@@ -88,7 +88,7 @@ Partial Public Class SalesReports3
             If HayQueNumerarDos Then
                 ' The terminal and shift are converted from the raw parameters, not from the
                 ' stripped TURNO and TERMINAL strings. CDec throws if either is not numeric.
-                SW_Numeracion = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.Ticket, CDec(Parametro("TERMINAL")), ParametroDate("FECHA"), CDec(Parametro("TURNO")))
+                SW_Numeracion = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ArqueoCaja, CDec(Parametro("TERMINAL")), ParametroDate("FECHA"), CDec(Parametro("TURNO")))
 
                 IMP.EscribirTexto(Traduc(5897) & CStr(SW_Numeracion))
             End If

@@ -385,7 +385,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("HayQueNumerarDos") = True Then
                 Dim NumeroCalculado As Decimal
                 ' Uses only the start of the terminal and date ranges together with the shift.
-                NumeroCalculado = NumberingService.Numeracion(ShiftCalculator.NumberingKind.General, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), ParametroDec("Turno"))
+                NumeroCalculado = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenDiario, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), ParametroDec("Turno"))
                 ' When the result is not positive, Numeracion and DescNumeracion are not assigned
                 ' here.
                 If NumeroCalculado > 0 Then

@@ -79,7 +79,7 @@ Partial Public Class CashCountReport
             TurnoImpresion = Parametro("TURNO")
             ' The numbering here is computed from terminal, date and shift, whereas the block
             ' above uses only the initial terminal.
-            alTerminal = ShiftCalculator.agut(ShiftCalculator.NumberingKind.Punto, TerminalImpresion, FechaImpresion, TurnoImpresion)
+            alTerminal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ArqueoCaja, TerminalImpresion, FechaImpresion, TurnoImpresion)
             Imp.EscribirTexto(Traducs.Traducs.Traduc(5897) + alTerminal.ToString)
         End If
         Imp.EscribirTexto(VarTrabajo.Ralla)

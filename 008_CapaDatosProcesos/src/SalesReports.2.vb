@@ -206,7 +206,7 @@ Public Class SalesReports
                     ' so the lookup below must use the field that matches the mode.
                     If OpcionListar = "L" Then
                         TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
-                        TUANT = LocalNameResolver.aipq(TCBID)
+                        TUANT = LocalNameResolver.ObtenerDescripcionLocal(TCBID)
                         TTiempo2 = TTer(PLUr1)
                         TTiempoDesc = TerminalMaintenanceValidator.akeb(TTiempo2)
                     Else
@@ -368,7 +368,7 @@ Public Class SalesReports
                     Next
                     If OpcionListar = "L" Then
                         TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
-                        TUANT = LocalNameResolver.aipq(TCBID)
+                        TUANT = LocalNameResolver.ObtenerDescripcionLocal(TCBID)
                         TTiempo2 = TTer(PLUr1)
                         TTiempoDesc = TerminalMaintenanceValidator.akeb(TTiempo2)
                     Else
@@ -464,7 +464,7 @@ Public Class SalesReports
                     'Sweden
                     If OpcionListar = "L" Then
                         TCBID = TerminalMaintenanceValidator.akdy(TTer(PLUr1))
-                        TUANT = LocalNameResolver.aipq(TCBID)
+                        TUANT = LocalNameResolver.ObtenerDescripcionLocal(TCBID)
                         TTiempo2 = TTer(PLUr1)
                         TTiempoDesc = TerminalMaintenanceValidator.akeb(TTiempo2)
                     Else

@@ -387,7 +387,7 @@ Partial Public Class SalesReports
                     Terminal = Fila1.Codigo_Local
                     IndiceLocales = IndiceLocales + 1
                     TerminalCod(IndiceLocales) = Terminal
-                    TerminalDes(IndiceLocales) = LocalNameResolver.aipq(Terminal)
+                    TerminalDes(IndiceLocales) = LocalNameResolver.ObtenerDescripcionLocal(Terminal)
                 End If
             Next
 

@@ -266,7 +266,7 @@ Partial Public Class SalesReports
                     ' For "T", the key is the terminal itself.
                     If OpcionListar = "L" Then
                         perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
-                        perio1 = LocalNameResolver.aipq(perio0)
+                        perio1 = LocalNameResolver.ObtenerDescripcionLocal(perio0)
                         perio2 = tics(llin)
                         perio3 = TerminalMaintenanceValidator.akeb(perio2)
                     Else
@@ -350,7 +350,7 @@ Partial Public Class SalesReports
 
                     If OpcionListar = "L" Then
                         perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
-                        perio1 = LocalNameResolver.aipq(perio0)
+                        perio1 = LocalNameResolver.ObtenerDescripcionLocal(perio0)
                         perio2 = tics(llin)
                         perio3 = TerminalMaintenanceValidator.akeb(perio2)
                     Else
@@ -432,7 +432,7 @@ Partial Public Class SalesReports
 
                     If OpcionListar = "L" Then
                         perio0 = TerminalMaintenanceValidator.akdy(tics(llin))
-                        perio1 = LocalNameResolver.aipq(perio0)
+                        perio1 = LocalNameResolver.ObtenerDescripcionLocal(perio0)
                         perio2 = tics(llin)
                         perio3 = TerminalMaintenanceValidator.akeb(perio2)
                     Else

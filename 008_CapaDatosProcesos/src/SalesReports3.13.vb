@@ -135,7 +135,7 @@ Partial Public Class SalesReports3
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))
                 End If
                 If HayQueNumerarTurnos = True Then
-                    NumCorTerminal = ShiftCalculator.ObtenerNumeroTurno(ShiftCalculator.NumberingKind.Terminal, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
+                    NumCorTerminal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))
                 End If
                 Impresion.EscribirTexto(VarTrabajo.Ralla)

@@ -132,7 +132,7 @@ Public Class SalesReports3
                     If ExisteReg = False Then
                         Linea = Linea + 1
                         If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.GetTerminalName(TermRup)
-                        If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.GetLocalName(TermRup)
+                        If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.ObtenerDescripcionLocal(TermRup)
                         If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.BuildGroup(TermRup)
                         ' Returns are folded into sales only when a line is first created, not
                         ' when merging. For example, sales of 500 over 10 tickets with returns of
@@ -222,7 +222,7 @@ Public Class SalesReports3
                 If ExisteReg = False Then
                     Linea = Linea + 1
                     If ParametroSQL("OpcionListar") = "'T'" Then DesTermRup = TerminalMaintenanceValidator.GetTerminalName(TermRup)
-                    If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.GetLocalName(TermRup)
+                    If ParametroSQL("OpcionListar") = "'L'" Then DesTermRup = LocalNameResolver.ObtenerDescripcionLocal(TermRup)
                     If ParametroSQL("OpcionListar") = "'G'" Then DesTermRup = GroupFilterBuilder.BuildGroup(TermRup)
                     If AppConfiguration.AddReturnsToSales() = True Then
                         ImpVenta += ImpDevol

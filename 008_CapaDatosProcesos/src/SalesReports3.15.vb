@@ -152,7 +152,7 @@ Partial Public Class SalesReports3
                         Terminal_Anterior = TerminalMaintenanceValidator.DescripcionTerminal(CDec(Terminal.NumericoInt5))
                     End If
                     If CStr(ParametroSQL("OpcionListar")) = "'L'" Then
-                        Terminal_Anterior = LocalNameResolver.DescripcionLocal(CDec(Terminal.NumericoInt5))
+                        Terminal_Anterior = LocalNameResolver.ObtenerDescripcionLocal(CDec(Terminal.NumericoInt5))
                     End If
                     '
                     If CStr(ParametroSQL("OpcionListar")) = "'G'" Then

@@ -430,7 +430,7 @@ Partial Public Class SalesReports3
 
                 If CBool(ParametroSQL("HayQueNumerarDos")) Then
                     'Numeracion
-                    Dim iNumeracionDos As Decimal = NumberingService.agva(ShiftCalculator.NumberingKind.SEGUNDONUMERACION, ParametroDec("TERMINAL"), ParametroDate("FECHA"), ParametroDec("TURNO"))
+                    Dim iNumeracionDos As Decimal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ArqueoCaja, ParametroDec("TERMINAL"), ParametroDate("FECHA"), ParametroDec("TURNO"))
                     ' The numbering parameters are set only for a positive number, so the report
                     ' keeps its defaults otherwise.
                     If iNumeracionDos > 0 Then

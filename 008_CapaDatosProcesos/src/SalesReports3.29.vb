@@ -119,7 +119,7 @@ Partial Public Class SalesReports3
                     impresion.EscribirTexto(Traduc(5897) & Numeroini)
                 End If
                 If HayQueNumerarDos Then
-                    Numeroini = ShiftCalculator.agut(ShiftCalculator.NumberingKind.oo, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
+                    Numeroini = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
                     impresion.EscribirTexto(Traduc(5897) & Numeroini)
                 End If
 

@@ -364,7 +364,7 @@ Public Class SalesReports3
                             aa_TerAnt = TerminalMaintenanceValidator.akeb(aa_TotAnt)
                         End If
                         If ParametroSQL("OpcionListar") = "'L'" Then
-                            aa_TerAnt = LocalNameResolver.aipq(aa_TotAnt)
+                            aa_TerAnt = LocalNameResolver.ObtenerDescripcionLocal(aa_TotAnt)
                         End If
                         If ParametroSQL("OpcionListar") = "'G'" Then
                             aa_TerAnt = GroupFilterBuilder.agzf(aa_TotAnt)
@@ -433,7 +433,7 @@ Public Class SalesReports3
                         aa_TerAnt = TerminalMaintenanceValidator.akeb(aa_TotAnt)
                     End If
                     If ParametroSQL("OpcionListar") = "'L'" Then
-                        aa_TerAnt = LocalNameResolver.aipq(aa_TotAnt)
+                        aa_TerAnt = LocalNameResolver.ObtenerDescripcionLocal(aa_TotAnt)
                     End If
                     If ParametroSQL("OpcionListar") = "'G'" Then
                         aa_TerAnt = GroupFilterBuilder.agzf(aa_TotAnt)

@@ -147,7 +147,7 @@ Partial Class SalesReports3
                         StDescripcion = TerminalMaintenanceValidator.Terminal_NumeroYestado(R.NumericoInt5)
                     End If
                     If ParametroSQL("OpcionListar") = "'L'" Then
-                        StDescripcion = LocalNameResolver.DtDatosVarios_NumeroYestado(R.NumericoInt5)
+                        StDescripcion = LocalNameResolver.ObtenerDescripcionLocal(R.NumericoInt5)
                     End If
 
                     If ParametroSQL("OpcionListar") = "'G'" Then
@@ -391,7 +391,7 @@ Partial Class SalesReports3
             End If
 
             If ParametroSQL("HayQueNumerarDos") Then
-                Dim Numero As Decimal = NumberingService.DtMovimientos_AjustarNumeracion(ShiftCalculator.NumberingKind.TicketVenta, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), ParametroDec("Turno"))
+                Dim Numero As Decimal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.TotalVentas, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), ParametroDec("Turno"))
                 ' Numbering parameters are set only for a positive number, which is taken from the
                 ' initial terminal, date and shift.
                 If Numero > 0 Then

@@ -93,7 +93,7 @@ Partial Public Class SalesReports3
             ' If both numbering options are set, two lines with the same label are printed and the
             ' second uses the shift-based number.
             If HayNumDos Then
-                hTkIni = ShiftCalculator.agut(ShiftCalculator.NumberingKind.NumeroByYearTerminal, Parametro("TerminalInicial"), ParametroDate("FechaInicial"), Parametro("Turno"))
+                hTkIni = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.TotalVentas, Parametro("TerminalInicial"), ParametroDate("FechaInicial"), Parametro("Turno"))
                 impresora.EscribirTexto(Traduc(5897) & hTkIni)
             End If
 

@@ -503,7 +503,7 @@ Public Class SalesReports3
             ' DescNumeracion unset.
             If CBool(Me.ParametroSQL("HayQueNumerarDos")) Then
                 Dim Numeracion As Decimal
-                Numeracion = NumberingService.agva(ShiftCalculator.NumberingKind.Fichas, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), CDec(ParametroDec("Turno")))
+                Numeracion = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), CDec(ParametroDec("Turno")))
                 If Numeracion > 0 Then
                     Me.AsignarParametro("Numeracion", Numeracion, True)
                     Me.AsignarParametro("DescNumeracion", (Traduc(10797)), False)

@@ -84,7 +84,7 @@ Public Class SalesReports3
             End If
 
             If EsNum2 = True Then
-                numpri = ShiftCalculator.CalcularNumeroLibro(ShiftCalculator.NumberingKind.PorTurno, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
+                numpri = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
                 cli_imp.EscribirTexto(Traduc(5897) & CStr(numpri))
             End If
 

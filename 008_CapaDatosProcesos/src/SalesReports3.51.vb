@@ -552,7 +552,7 @@ Partial Public Class SalesReports3
 
                 ' This reads back the FECHA, TERMINAL and TURNO parameters assigned at the start,
                 ' so those assignments must happen first.
-                SerieArq = NumberingService.RetSerieImpresoraLim(ShiftCalculator.NumberingKind.SerieArqueo, ParametroDec("TERMINAL"), ParametroDate("FECHA"), ParametroDec("TURNO"))
+                SerieArq = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ArqueoCaja, ParametroDec("TERMINAL"), ParametroDate("FECHA"), ParametroDec("TURNO"))
 
                 ' Numbering parameters are set only for a positive series, so a zero result leaves
                 ' the report without them.

@@ -483,7 +483,7 @@ Partial Public Class SalesReports3
             ' The numbering parameters are set only when a positive number is returned. Otherwise
             ' the report keeps whatever values they already had.
             If CBool(ParametroSQL("HayQueNumerarDos")) Then
-                Dim nNumDos As Decimal = NumberingService.ObtenerNumeracion(ShiftCalculator.NumberingKind.NumReseteoDOS, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), ParametroDec("Turno"))
+                Dim nNumDos As Decimal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), ParametroDec("Turno"))
                 If nNumDos > 0 Then
                     AsignarParametro("Numeracion", nNumDos, True)
                     AsignarParametro("DescNumeracion", Traducs.Traducs.Traduc(10797), False)

@@ -173,7 +173,7 @@ Partial Public Class SalesReports3
                 ' A number is assigned only when the parameter asks for one and the service
                 ' returns a positive value.
                 If CBool(ParametroSQL("HayQueNumerarDos")) Then
-                    Dim pSigNumeracion As Decimal = NumberingService.SigNumero(ShiftCalculator.NumberingKind.vale, ParametroDec("TERMINAL"), ParametroDate("FECHA"), ParametroDec("TURNO"))
+                    Dim pSigNumeracion As Decimal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ArqueoCaja, ParametroDec("TERMINAL"), ParametroDate("FECHA"), ParametroDec("TURNO"))
                     If pSigNumeracion > 0 Then
                         AsignarParametro("Numeracion", pSigNumeracion, True)
                         AsignarParametro("DescNumeracion", Traducs.Traducs.Traduc(10797))

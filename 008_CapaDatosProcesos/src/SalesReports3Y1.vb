@@ -489,7 +489,7 @@ Partial Public Class SalesReports3
             Dim fICVSN As Decimal
 
             If CBool(Me.ParametroSQL("HayQueNumerarDos")) Then
-                fICVSN = NumberingService.agva(ShiftCalculator.NumberingKind.Caja, Me.ParametroDec("TerminalInicial"), Me.ParametroDate("FechaInicial"), Me.ParametroDec("Turno"))
+                fICVSN = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, Me.ParametroDec("TerminalInicial"), Me.ParametroDate("FechaInicial"), Me.ParametroDec("Turno"))
 
                 ' Numbering parameters are set only when a number above zero comes back.
                 If fICVSN > 0 Then
