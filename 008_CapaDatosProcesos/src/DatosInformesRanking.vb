@@ -235,7 +235,7 @@ Public Class PluTyCListing
 
             ' Argument 6 holds sales units and argument 13 purchase units. The purchase loop swaps
             ' which of the two is zero, so the totals further down keep them apart.
-            TablaCompras.AgregarFila(PLU_c, Descripcion_c, Modelo_c, _
+            TablaCompras.AddDtCompraVentaPLUTyCRow(PLU_c, Descripcion_c, Modelo_c, _
                                             TyCD1_c, TyCD2_c, Unidades_c, PrecioCoste_c, PrecioVenta_c, Temporada_c, Proveedor_c, Nom_Proveedor_c, TyCCompleto_c, 0, CodFamilia_c, DescFamilia_c, CodSubfamilia_c, DescSubfamilia_c)
 
         Next
@@ -313,7 +313,7 @@ Public Class PluTyCListing
                TyCD2_c.ToString.PadLeft(3, "0") &
                "000"
 
-            TablaCompras.AgregarFila(PLU_c, Descripcion_c, Modelo_c, _
+            TablaCompras.AddDtCompraVentaPLUTyCRow(PLU_c, Descripcion_c, Modelo_c, _
                                            TyCD1_c, TyCD2_c, 0, PrecioCoste_c, PrecioVenta_c, Temporada_c, Proveedor_c, Nom_Proveedor_c, TyCCompleto_c, Unidades_c, CodFamilia_c, DescFamilia_c, CodSubfamilia_c, DescSubfamilia_c)
         Next
 
@@ -476,7 +476,7 @@ Public Class PluTyCListing
 
             ' The arguments are positional and must keep the order used when the detail rows were
             ' added.
-            TablaAux.AgregarFila(CampoAux(i), fDescripcionAux(i), fModeloAux(i), _
+            TablaAux.AddDtCompraVentaPLUTyCRow(CampoAux(i), fDescripcionAux(i), fModeloAux(i), _
                                   fColorAux(i), fTallaAux(i), UdsCompra_c, CosteCompra_c, VentaCompra_c, _
                                   ftemporadaAux(i), fProveedorAux(i), fNombreProveedorAux(i), fPLUAux(i), UnidadesCompra_c, fFamiliaAux(i), fDescFamiliaAux(i), fSubFamaliaAux(i), fDescSubFamiliaAux(i))
 

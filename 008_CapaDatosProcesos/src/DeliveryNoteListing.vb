@@ -164,9 +164,9 @@ Partial Public Class SalesReports3
                     ' from this row, which opens the next note.
                     Total_Fac = DtSerieVenta.Importe_Pago
                 Else
-                    ' Rows of one note accumulate their payment amounts here. Rows where apqf() is
-                    ' true add nothing to the paid amount.
-                    If Not DtSerieVenta.apqf() Then Total_Fac = Total_Fac + DtSerieVenta.Importe_Pago
+                    ' Rows of one note accumulate their payment amounts here. Rows with no Importe_Pago
+                    ' add nothing to the paid amount.
+                    If Not DtSerieVenta.IsImporte_PagoNull() Then Total_Fac = Total_Fac + DtSerieVenta.Importe_Pago
                 End If
 
                 Codigo_Cliente = DtSerieVenta.Codigo_Cliente

@@ -53,7 +53,7 @@ Partial Public Class SalesReports
                     ' Customers whose totals across all years and types come to zero or less get
                     ' no row.
                     If xTotalesCliente > 0 Then
-                        dtFinal.aeju(zSQL.FechaMinima, xFactu1(1), xFactu1(2), xFactu1(3), xFactu1(4), xCliente, xNombre_cliente, xFactu2(1), xFactu2(2), xFactu2(3), xFactu2(4), xFactu3(1), xFactu3(2), xFactu3(3), xFactu3(4), xFactu4(1), xFactu4(2), xFactu4(3), xFactu4(4), xFactu5(1), xFactu5(2), xFactu5(3), xFactu5(4), xFactu6(1), xFactu6(2), xFactu6(3), xFactu6(4))
+                        dtFinal.AddDtFinalAlba1Row(zSQL.FechaMinima, xFactu1(1), xFactu1(2), xFactu1(3), xFactu1(4), xCliente, xNombre_cliente, xFactu2(1), xFactu2(2), xFactu2(3), xFactu2(4), xFactu3(1), xFactu3(2), xFactu3(3), xFactu3(4), xFactu4(1), xFactu4(2), xFactu4(3), xFactu4(4), xFactu5(1), xFactu5(2), xFactu5(3), xFactu5(4), xFactu6(1), xFactu6(2), xFactu6(3), xFactu6(4))
                     End If
                     xTotalesCliente = 0
                     xFactu1(1) = 0 : xFactu2(1) = 0 : xFactu3(1) = 0 : xFactu4(1) = 0 : xFactu5(1) = 0 : xFactu6(1) = 0
@@ -93,7 +93,7 @@ Partial Public Class SalesReports
                 xTotalesCliente += xFactu1(4) : xTotalesCliente += xFactu2(4) : xTotalesCliente += xFactu3(4) : xTotalesCliente += xFactu4(4) : xTotalesCliente += xFactu5(4) : xTotalesCliente += xFactu6(4)
 
                 If xTotalesCliente > 0 Then
-                    dtFinal.aeju(zSQL.FechaMinima, xFactu1(1), xFactu1(2), xFactu1(3), xFactu1(4), xCliente, xNombre_cliente, xFactu2(1), xFactu2(2), xFactu2(3), xFactu2(4), xFactu3(1), xFactu3(2), xFactu3(3), xFactu3(4), xFactu4(1), xFactu4(2), xFactu4(3), xFactu4(4), xFactu5(1), xFactu5(2), xFactu5(3), xFactu5(4), xFactu6(1), xFactu6(2), xFactu6(3), xFactu6(4))
+                    dtFinal.AddDtFinalAlba1Row(zSQL.FechaMinima, xFactu1(1), xFactu1(2), xFactu1(3), xFactu1(4), xCliente, xNombre_cliente, xFactu2(1), xFactu2(2), xFactu2(3), xFactu2(4), xFactu3(1), xFactu3(2), xFactu3(3), xFactu3(4), xFactu4(1), xFactu4(2), xFactu4(3), xFactu4(4), xFactu5(1), xFactu5(2), xFactu5(3), xFactu5(4), xFactu6(1), xFactu6(2), xFactu6(3), xFactu6(4))
                 End If
 
             End If
@@ -153,7 +153,7 @@ Partial Public Class SalesReports
                 If drArq.Estado_Caja = 0 Then
                 Else
                     xNombre = TerminalMaintenanceValidator.akeb(drArq.Terminal)
-                    dtZonas.aeki(0, 0, xNombre, 0, 0, 0, 0, 0, drArq.Fecha_Cierre_Caja)
+                    dtZonas.AddDtEspecial135Row(0, 0, xNombre, 0, 0, 0, 0, 0, drArq.Fecha_Cierre_Caja)
                 End If
             Next
             dtArq = Nothing
@@ -237,22 +237,22 @@ Partial Public Class SalesReports
             Dim xMedia_Tarde As Decimal
             If xTotalComensales_Tarde > 0 Then xMedia_Tarde = (xTotal_Tarde / xTotalComensales_Tarde)
 
-            dtZonas.aeki(1, 1, "ZONA CAFETERIA", xTotal, xTotalComensales, xMedia, xMediasCaballetes, 0, zSQL.FechaMinima)
-            dtZonas.aeki(2, 2, "ZONA RESTAURANTE", xTotal_Tarde, xTotalComensales_Tarde, xMedia_Tarde, xMesasServidas_Tarde, 0, zSQL.FechaMinima)
+            dtZonas.AddDtEspecial135Row(1, 1, "ZONA CAFETERIA", xTotal, xTotalComensales, xMedia, xMediasCaballetes, 0, zSQL.FechaMinima)
+            dtZonas.AddDtEspecial135Row(2, 2, "ZONA RESTAURANTE", xTotal_Tarde, xTotalComensales_Tarde, xMedia_Tarde, xMesasServidas_Tarde, 0, zSQL.FechaMinima)
             ' Rows 1 and 2 are the zones. Payment rows follow from 3 in ascending method code, and
             ' the Albaranes row comes last.
             Dim xNumRow As Integer = 2
             For i As Integer = 1 To 99
                 If xFormasPago(i) <> "" Then
                     xNumRow += 1
-                    dtZonas.aeki(xNumRow, 3, xFormasPago(i), 0, 0, 0, xImportesPagoZona1(i), xImportesPagoZona2(i), zSQL.FechaMinima)
+                    dtZonas.AddDtEspecial135Row(xNumRow, 3, xFormasPago(i), 0, 0, 0, xImportesPagoZona1(i), xImportesPagoZona2(i), zSQL.FechaMinima)
                 End If
             Next
 
             ' The Albaranes row appears only when the remainder is nonzero in either zone.
             If xImportesPagoZona1(0) <> 0 OrElse xImportesPagoZona2(0) <> 0 Then
                 xNumRow += 1
-                dtZonas.aeki(xNumRow, 3, "Albaranes", 0, 0, 0, xImportesPagoZona1(0), xImportesPagoZona2(0), zSQL.FechaMinima)
+                dtZonas.AddDtEspecial135Row(xNumRow, 3, "Albaranes", 0, 0, 0, xImportesPagoZona1(0), xImportesPagoZona2(0), zSQL.FechaMinima)
             End If
 
             dtZonas.AcceptChanges()

@@ -173,7 +173,7 @@ Public Class SalesReports
             For Each FilaFP In TaFormasPago.Select("", "Serie,Numero")
                 If FilaFP.Serie <> CodComprobanteWHERE OrElse FilaFP.Numero <> NumComprobanteWHERE Then
                     For Each FilaDocEsp In TaDocEsp.Select("Serie = '" & CodComprobanteWHERE & "' AND Numero = " & NumComprobanteWHERE)
-                        If FilaDocEsp.afmm Then
+                        If FilaDocEsp.IsImporteCobradoNull Then
                             FilaDocEsp.ImporteCobrado = 0
                         End If
                         FilaDocEsp.ImporteCobrado = BaseActualFP
@@ -194,7 +194,7 @@ Public Class SalesReports
                     MiProva = True
                 Next
                 If MiProva Then
-                    TaSubLin.aelh(FilaFP.Serie, FilaFP.Numero, CodigoFP, FilaFP.Importe_Pago, 0, FilaFP.Tipo, "", True)
+                    TaSubLin.AddDtSubEspecial136Row(FilaFP.Serie, FilaFP.Numero, CodigoFP, FilaFP.Importe_Pago, 0, FilaFP.Tipo, "", True)
                     TotalCobrado += FilaFP.Importe_Pago
                 End If
                 BaseActualFP += FilaFP.Importe_Pago
@@ -207,7 +207,7 @@ Public Class SalesReports
             ' here. This is skipped when no payment row was read.
             If CodComprobanteWHERE <> "" Then
                 For Each FilaDocEsp In TaDocEsp.Select("Serie = '" & CodComprobanteWHERE & "' AND Numero = " & NumComprobanteWHERE)
-                    If FilaDocEsp.afmm Then
+                    If FilaDocEsp.IsImporteCobradoNull Then
                         FilaDocEsp.ImporteCobrado = 0
                     End If
                     FilaDocEsp.ImporteCobrado = BaseActualFP
@@ -215,10 +215,10 @@ Public Class SalesReports
             End If
 
 
-            ' When afme is false, the description of the client's default payment method is
-            ' stored. Otherwise the description is cleared.
+            ' When the client has a default payment method, its description is stored. Otherwise the
+            ' description is cleared.
             For Each FilaDocEsp In TaDocEsp.Select()
-                If FilaDocEsp.afme Then
+                If FilaDocEsp.IsForma_PagoNull Then
                     FilaDocEsp.DescFPCliente = ""
                 Else
                     For Each Fila In TaFor.Select("Codigo =" & FilaDocEsp.Forma_Pago)
@@ -442,7 +442,7 @@ Public Class SalesReports
                     ' Invoice lines are appended to the ticket table so the main listing shows
                     ' both kinds. This happens after the ticket totals were taken, so these rows
                     ' never enter the ticket counts above.
-                    TaDocEsp.aekt(0, FilaDoc.Fecha_Factura, FilaDoc.Articulo, FilaDoc.Descripcion, FilaDoc.Unidades, BaseActualFP, Comprob,
+                    TaDocEsp.AddDtEspecial136Row(0, FilaDoc.Fecha_Factura, FilaDoc.Articulo, FilaDoc.Descripcion, FilaDoc.Unidades, BaseActualFP, Comprob,
                                                                             FilaDoc.Codigo_Cliente, FilaDoc.Nombre_Fiscal, FilaDoc.Nif_Cliente,
                                                                             FilaDoc.Tipo_Cliente, False, FilaDoc.Serie_Factura, FilaDoc.Num_Factura,
                                                                             FilaDoc.Total_Factura, 0, 0, "", 0, FilaDoc.Cobros_Total_Pagado, CodigoFP, Tipo)
@@ -483,7 +483,7 @@ Public Class SalesReports
                         If ReciboPagado Then
                             TotalCobradoGes += ImporteDeCobroWHERE
                         End If
-                        TaSubLin.aelh(CodComprobanteVto, NumeroRecibo, DescMedioCobro, ImporteDeCobroWHERE, 0, Tipo, "", ReciboPagado)
+                        TaSubLin.AddDtSubEspecial136Row(CodComprobanteVto, NumeroRecibo, DescMedioCobro, ImporteDeCobroWHERE, 0, Tipo, "", ReciboPagado)
                         CodComprobante = FilaVto("Serie")
                     End If
                 Next
@@ -529,7 +529,7 @@ Public Class SalesReports
 
             ' Arguments go in collected/pending pairs: counts first, then base, then VAT, tickets
             ' before invoices.
-            TaTotal.aemb(NumDocsCobrados, NumeroDeRecibosFP, NumDocsFacturCobrados, NumDocsFactur, TotalBaseDocCob, TotalBaseDoc, TotalBaseFactCob, TotalBaseFact, TotalIvaDocCob, TotalIvaDoc, TotalIvaFactCob, TotalIvaFact)
+            TaTotal.AddDtEspecial136TotalesRow(NumDocsCobrados, NumeroDeRecibosFP, NumDocsFacturCobrados, NumDocsFactur, TotalBaseDocCob, TotalBaseDoc, TotalBaseFactCob, TotalBaseFact, TotalIvaDocCob, TotalIvaDoc, TotalIvaFactCob, TotalIvaFact)
 
 
             'TOTALS PER FORMA DE PAGO
@@ -567,7 +567,7 @@ Public Class SalesReports
                 End If
             Next
             For i As Integer = 0 To NumMediosCobro
-                TaFinal.aeml(mNumRecibos(i), mDescMedioCobro(i), mImporte(i))
+                TaFinal.AddDtEspecial136TotalFPRow(mNumRecibos(i), mDescMedioCobro(i), mImporte(i))
             Next
             TaFinal.AcceptChanges()
             'fi_________________
@@ -577,7 +577,7 @@ Public Class SalesReports
             Dim Recibos As Decimal = NumeroDeRecibosFP + NumDocsFactur
             ' The PENDENT row appears only when a pending base or VAT amount remains.
             If Pendent <> 0 Then
-                TaFinal.aeml(Recibos, "PENDENT", Pendent)
+                TaFinal.AddDtEspecial136TotalFPRow(Recibos, "PENDENT", Pendent)
             End If
 
             AsignarParametro("xTitulo", TituloListado, True)

@@ -159,7 +159,7 @@ Partial Public Class SalesReports
                                 ' capitalized.
                                 DiaSemana = Traducs.Traducs.PrimeraEnMayusculas(dtArray(conDia).ToString("dddd"))
 
-                                dtDatos.aecq(contadorDto, dtArray(conDia), dbAux, DiaSemana, CodigoTurno, TotalSinIva, ContadorDocumentos, TotalDocumento,
+                                dtDatos.AddDtInformeEspecial53Row(contadorDto, dtArray(conDia), dbAux, DiaSemana, CodigoTurno, TotalSinIva, ContadorDocumentos, TotalDocumento,
                                          ImporteIvaDocumento1, ImporteIvaDocumento2, ImporteIvaDocumento3, ivaAux(0), ivaAux(1), ivaAux(2))
                             End If
                             TotalDocumento = 0
@@ -223,7 +223,7 @@ Partial Public Class SalesReports
                         CodigoTurno = ShiftDescriber.akkv(dbAux)
                         DiaSemana = Traducs.Traducs.PrimeraEnMayusculas(dtArray(conDia).ToString("dddd"))
 
-                        dtDatos.aecq(contadorDto, dtArray(conDia), dbAux, DiaSemana, CodigoTurno, TotalSinIva, ContadorDocumentos, TotalDocumento,
+                        dtDatos.AddDtInformeEspecial53Row(contadorDto, dtArray(conDia), dbAux, DiaSemana, CodigoTurno, TotalSinIva, ContadorDocumentos, TotalDocumento,
                                  ImporteIvaDocumento1, ImporteIvaDocumento2, ImporteIvaDocumento3, ivaAux(0), ivaAux(1), ivaAux(2))
                     End If
 

@@ -121,23 +121,23 @@ Partial Public Class SalesReports
 
                 If CDec(fila.Item("IVA1")) <> 0 OrElse CDec(fila.Item("Base1")) <> 0 Then
                     nume = nume + 1
-                    ef.Add(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base1")), CDec(fila.Item("IVA1")), CDec(fila.Item("Importe_IVA1")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
+                    ef.AddDtFraSustitutivasDetalleRow(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base1")), CDec(fila.Item("IVA1")), CDec(fila.Item("Importe_IVA1")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
                 End If
                 If CDec(fila.Item("IVA2")) <> 0 OrElse CDec(fila.Item("Base2")) <> 0 Then
                     nume = nume + 1
-                    ef.Add(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base2")), CDec(fila.Item("IVA2")), CDec(fila.Item("Importe_IVA2")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
+                    ef.AddDtFraSustitutivasDetalleRow(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base2")), CDec(fila.Item("IVA2")), CDec(fila.Item("Importe_IVA2")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
                 End If
                 If CDec(fila.Item("IVA3")) <> 0 OrElse CDec(fila.Item("Base3")) <> 0 Then
                     nume = nume + 1
-                    ef.Add(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base3")), CDec(fila.Item("IVA3")), CDec(fila.Item("Importe_IVA3")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
+                    ef.AddDtFraSustitutivasDetalleRow(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base3")), CDec(fila.Item("IVA3")), CDec(fila.Item("Importe_IVA3")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
                 End If
                 If CDec(fila.Item("IVA4")) <> 0 OrElse CDec(fila.Item("Base4")) <> 0 Then
                     nume = nume + 1
-                    ef.Add(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base4")), CDec(fila.Item("IVA4")), CDec(fila.Item("Importe_IVA4")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
+                    ef.AddDtFraSustitutivasDetalleRow(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base4")), CDec(fila.Item("IVA4")), CDec(fila.Item("Importe_IVA4")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
                 End If
                 If CDec(fila.Item("IVA5")) <> 0 OrElse CDec(fila.Item("Base5")) <> 0 Then
                     nume = nume + 1
-                    ef.Add(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base5")), CDec(fila.Item("IVA5")), CDec(fila.Item("Importe_IVA5")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
+                    ef.AddDtFraSustitutivasDetalleRow(CStr(fila.Item("Numero_Documento")), CDate(fila.Item("Fecha")), CDec(fila.Item("Base5")), CDec(fila.Item("IVA5")), CDec(fila.Item("Importe_IVA5")), 0, nume, CStr(fila.Item("Serie")), CDec(fila.Item("Numero")))
                 End If
 
             Next fila
@@ -525,7 +525,7 @@ Partial Public Class SalesReports
 
                     ' Num_Albaran is turned into text so delivery notes and till documents share
                     ' one number column.
-                    stockdocs.Add(CType(ab, DsInformesTres.DtAlbaLotesRow).Articulo, CType(ab, DsInformesTres.DtAlbaLotesRow).Lote, CType(ab, DsInformesTres.DtAlbaLotesRow).Fecha, CType(ab, DsInformesTres.DtAlbaLotesRow).Unidades, CType(ab, DsInformesTres.DtAlbaLotesRow).Serie, CStr(CType(ab, DsInformesTres.DtAlbaLotesRow).Num_Albaran), artcli(ncli), razcli(ncli), dircli(ncli), cpscli(ncli), pobcli(ncli), tel1cli(ncli), tel2cli(ncli), ematcli(ncli), reschat(ncli), dirtrazcli(ncli), cpstrazcli(ncli), pobstrazcli(ncli), resl1trazcli(ncli), resl2trazcli(ncli), ematrazcli(ncli), desfecha)
+                    stockdocs.AddDtSeguimientoRow(CType(ab, DsInformesTres.DtAlbaLotesRow).Articulo, CType(ab, DsInformesTres.DtAlbaLotesRow).Lote, CType(ab, DsInformesTres.DtAlbaLotesRow).Fecha, CType(ab, DsInformesTres.DtAlbaLotesRow).Unidades, CType(ab, DsInformesTres.DtAlbaLotesRow).Serie, CStr(CType(ab, DsInformesTres.DtAlbaLotesRow).Num_Albaran), artcli(ncli), razcli(ncli), dircli(ncli), cpscli(ncli), pobcli(ncli), tel1cli(ncli), tel2cli(ncli), ematcli(ncli), reschat(ncli), dirtrazcli(ncli), cpstrazcli(ncli), pobstrazcli(ncli), resl1trazcli(ncli), resl2trazcli(ncli), ematrazcli(ncli), desfecha)
 
                 Next
 
@@ -544,7 +544,7 @@ Partial Public Class SalesReports
 
                     ' For till lines, PLU fills the article column and Numero fills the document
                     ' number.
-                    stockdocs.Add(CType(itr, DsInformesTres.DtTpvLotesRow).PLU, CType(itr, DsInformesTres.DtTpvLotesRow).Lote, CType(itr, DsInformesTres.DtTpvLotesRow).Fecha, CType(itr, DsInformesTres.DtTpvLotesRow).Unidades, CType(itr, DsInformesTres.DtTpvLotesRow).Serie, CStr(CType(itr, DsInformesTres.DtTpvLotesRow).Numero), artcli(ncli), razcli(ncli), dircli(ncli), cpscli(ncli), pobcli(ncli), tel1cli(ncli), tel2cli(ncli), ematcli(ncli), reschat(ncli), dirtrazcli(ncli), cpstrazcli(ncli), pobstrazcli(ncli), resl1trazcli(ncli), resl2trazcli(ncli), ematrazcli(ncli), desfecha)
+                    stockdocs.AddDtSeguimientoRow(CType(itr, DsInformesTres.DtTpvLotesRow).PLU, CType(itr, DsInformesTres.DtTpvLotesRow).Lote, CType(itr, DsInformesTres.DtTpvLotesRow).Fecha, CType(itr, DsInformesTres.DtTpvLotesRow).Unidades, CType(itr, DsInformesTres.DtTpvLotesRow).Serie, CStr(CType(itr, DsInformesTres.DtTpvLotesRow).Numero), artcli(ncli), razcli(ncli), dircli(ncli), cpscli(ncli), pobcli(ncli), tel1cli(ncli), tel2cli(ncli), ematcli(ncli), reschat(ncli), dirtrazcli(ncli), cpstrazcli(ncli), pobstrazcli(ncli), resl1trazcli(ncli), resl2trazcli(ncli), ematrazcli(ncli), desfecha)
 
                 Next
 

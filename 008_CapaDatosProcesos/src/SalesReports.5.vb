@@ -249,9 +249,9 @@ Partial Public Class SalesReports
                 End If
                 DiaSemana = CType(drC.Tipo, Integer)
                 TerminalAnt = drC.Terminal
-                ' The terminal description goes out as the end text only when apiw is False. The
+                ' The terminal description goes out as the end text only when it has one. The
                 ' last row of a group decides it.
-                If drC.apiw = False Then
+                If drC.IsDescripcionNull = False Then
                     MensajeFinTicket = drC.Descripcion
                 Else
                     MensajeFinTicket = ""

@@ -94,8 +94,8 @@ Partial Public Class SalesReports
                 End If
                 LineasGrabadas = CInt(Fila.Tipo)
                 Terminal = Fila.Terminal
-                ' The group keeps the description of its last row. It is blank when apiw is set.
-                If Not Fila.apiw Then
+                ' The group keeps the description of its last row. It is blank when it has no description.
+                If Not Fila.IsDescripcionNull Then
                     Descripcion = Fila.Descripcion
                 Else
                     Descripcion = ""

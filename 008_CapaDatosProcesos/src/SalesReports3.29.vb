@@ -398,7 +398,7 @@ Partial Public Class SalesReports3
                 Dim NumDoc As Decimal = DocumentoVenta.gzl(drO.Serie, drO.Numero)
                 ' Each fetched header adds one row to azfj; the last four arguments are always 0,
                 ' "" and 0.
-                DtAlbaranesNuevo.apew(drO.Total_Con_Propina, drO.Fecha, drO.Numero_Documento, drO.Numero, drO.Repartidor, drO.Nombre, drO.Serie, NumDoc, 0, "", 0)
+                DtAlbaranesNuevo.AddDtAlbaranesNuevoRow(drO.Total_Con_Propina, drO.Fecha, drO.Numero_Documento, drO.Numero, drO.Repartidor, drO.Nombre, drO.Serie, NumDoc, 0, "", 0)
             Next
             EnlazarListado(DtAlbaranesNuevo)
         End Sub

@@ -444,7 +444,7 @@ Partial Public Class SalesReports3
             For Each Difila In DfilaList
                 ' The number is looked up once per document from its series and number.
                 NumeroDocumentoGS = DocumentoVenta.ObtenerNumeroDocumentoGS(Difila.Serie, Difila.Numero)
-                DeliveryNotesTable.AnadirFila(Difila.Total_Con_Propina, Difila.Fecha, Difila.Numero_Documento, Difila.Numero, Difila.Codigo_Cliente, Difila.Nombre_Cliente, Difila.Serie, NumeroDocumentoGS, 0, "", 0)
+                DeliveryNotesTable.AddDtAlbaranesNuevoRow(Difila.Total_Con_Propina, Difila.Fecha, Difila.Numero_Documento, Difila.Numero, Difila.Codigo_Cliente, Difila.Nombre_Cliente, Difila.Serie, NumeroDocumentoGS, 0, "", 0)
             Next
             ' Marks the added rows as unchanged once the grouping table is filled and before it is
             ' bound to the report.

@@ -343,8 +343,8 @@ Partial Public Class SalesReports3
                     vComisionamostrar(comisionamostrarI) = comisionamostrarD
                     ' An agent with no matching record is shown under a translated placeholder
                     ' name. A null Comision is taken as 0, meaning no commission.
-                    If Not rowA.apit() Then vNombrecomercial(comisionamostrarI) = rowA.Nombre Else vNombrecomercial(comisionamostrarI) = Traducs.Traducs.Traduc(7111)
-                    If Not rowA.apim() Then vPorcentajecomision(comisionamostrarI) = rowA.Comision Else vPorcentajecomision(comisionamostrarI) = 0
+                    If Not rowA.IsNombreNull() Then vNombrecomercial(comisionamostrarI) = rowA.Nombre Else vNombrecomercial(comisionamostrarI) = Traducs.Traducs.Traduc(7111)
+                    If Not rowA.IsComisionNull() Then vPorcentajecomision(comisionamostrarI) = rowA.Comision Else vPorcentajecomision(comisionamostrarI) = 0
                 End If
             Next
 
@@ -372,15 +372,15 @@ Partial Public Class SalesReports3
                         End If
                         vDescripcionarticulo(jDescripcionarticulo) = jPLUhostelero
 
-                        If Not rowC.apis() Then vDescriRecortada(jDescripcionarticulo) = rowC.Descripcion Else vDescriRecortada(jDescripcionarticulo) = ""
+                        If Not rowC.IsDescripcionNull() Then vDescriRecortada(jDescripcionarticulo) = rowC.Descripcion Else vDescriRecortada(jDescripcionarticulo) = ""
                         If vPorcentajecomision(i) = 0 Then vPorcentajecomisionDescri(jDescripcionarticulo) = 0
 
                         ' A null rate from an unmatched item counts as 0.
-                        If Not rowC.apin() Then Porcomisiones(0) = rowC.Por_Comision1 Else Porcomisiones(0) = 0
-                        If Not rowC.apio() Then Porcomisiones(1) = rowC.Por_Comision2 Else Porcomisiones(1) = 0
-                        If Not rowC.apip() Then Porcomisiones(2) = rowC.Por_Comision3 Else Porcomisiones(2) = 0
-                        If Not rowC.apiq() Then Porcomisiones(3) = rowC.Por_Comision4 Else Porcomisiones(3) = 0
-                        If Not rowC.apir() Then Porcomisiones(4) = rowC.Por_Comision5 Else Porcomisiones(4) = 0
+                        If Not rowC.IsPor_Comision1Null() Then Porcomisiones(0) = rowC.Por_Comision1 Else Porcomisiones(0) = 0
+                        If Not rowC.IsPor_Comision2Null() Then Porcomisiones(1) = rowC.Por_Comision2 Else Porcomisiones(1) = 0
+                        If Not rowC.IsPor_Comision3Null() Then Porcomisiones(2) = rowC.Por_Comision3 Else Porcomisiones(2) = 0
+                        If Not rowC.IsPor_Comision4Null() Then Porcomisiones(3) = rowC.Por_Comision4 Else Porcomisiones(3) = 0
+                        If Not rowC.IsPor_Comision5Null() Then Porcomisiones(4) = rowC.Por_Comision5 Else Porcomisiones(4) = 0
 
                         ' Comision is read as a slot number, not a rate: 1 to 5 pick Por_Comision1
                         ' to Por_Comision5, e.g. Comision 3 takes Porcomisiones(2). 0 gives no

@@ -496,7 +496,7 @@ Partial Public Class SalesReports3
                 If ArrayFp(f) > 0 Then
                     ' One summary row is added per payment method, keyed by its number and
                     ' carrying the movement count and net amount.
-                    TablaFpCaja.alvk(CDec(f), zSQL.FechaMinima, ArrayContFp(f), ArrayImpFp(f), 0D, 0, 0, 9, ArrayNomFp(f), " ", " ", 0D)
+                    TablaFpCaja.AddFpCajaRow(CDec(f), zSQL.FechaMinima, ArrayContFp(f), ArrayImpFp(f), 0D, 0, 0, 9, ArrayNomFp(f), " ", " ", 0D)
                 End If
             Next
             ' The grouped concepts feed the main listing and the payment method summary feeds the
