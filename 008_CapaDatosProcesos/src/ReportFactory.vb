@@ -829,7 +829,7 @@ Partial Public Module ReportFactory
             Case ReportKind.Kind1004
                 report = CreateReport(GetType(SalesReports.Report1004), kind)
             Case ReportKind.Kind1005
-                report = CreateReport(GetType(SalesReports.CashCountReport), kind)
+                report = CreateReport(GetType(SalesReports3.CashCountReport), kind)
             Case ReportKind.Kind1006
                 report = CreateReport(GetType(SalesReports.PluSalesReport), kind)
             Case ReportKind.Kind1007
@@ -873,7 +873,7 @@ Partial Public Module ReportFactory
             Case ReportKind.Kind1026
                 report = CreateReport(GetType(SalesReports.Report1026), kind)
             Case ReportKind.Kind1027
-                report = CreateReport(GetType(SalesReports.DepartmentSalesReport2), kind)
+                report = CreateReport(GetType(SalesReports3.DepartmentSalesReport2), kind)
             Case ReportKind.Kind1028
                 report = CreateReport(GetType(SalesReports.CashRegisterReport), kind)
             Case ReportKind.Kind1029
@@ -1028,7 +1028,7 @@ Partial Public Module ReportFactory
             Case ReportKind.Kind10100
                 report = CreateReport(GetType(SalesReports.Report10100), kind)
             Case ReportKind.Kind10101
-                report = CreateReport(GetType(SalesReports.DailySummaryReport), kind)
+                report = CreateReport(GetType(SalesReports3.DailySummaryReport), kind)
             Case ReportKind.Kind10102
                 report = CreateReport(GetType(SalesReports.Report10102), kind)
             Case ReportKind.Kind10103
@@ -1086,7 +1086,7 @@ Partial Public Module ReportFactory
             Case ReportKind.Kind10129
                 report = CreateReport(GetType(SalesReports.Report10129), kind)
             Case ReportKind.Kind10130
-                report = CreateReport(GetType(SalesReports.DepartmentPlusReport2), kind)
+                report = CreateReport(GetType(SalesReports3.DepartmentPlusReport2), kind)
             Case ReportKind.Kind10131
                 report = CreateReport(GetType(SalesReports.Report10131), kind)
             Case ReportKind.Kind10132

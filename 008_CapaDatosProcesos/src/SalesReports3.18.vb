@@ -103,9 +103,9 @@ Partial Public Class SalesReports3
 
                 Call aImpresion.EscribirTexto(Traduc(4270) & CStr(Terminales(Ind_Todos)))
 
-                Call TerminalMaintenanceValidator.gEsFechaUltimo(Terminales(Ind_Todos))
-                ' This check is tested right after gEsFechaUltimo for the same terminal, so keep
-                ' the two together and in this order.
+                Call ParameterListing.ConfigurarImpresion(Terminales(Ind_Todos), False, 0, False, 0, PrintMode.Normal)
+                ' This check is tested right after ConfigurarImpresion for the same terminal, so
+                ' keep the two together and in this order.
                 If MostrarHoraImpresion Then
                     Call aImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If

@@ -11,6 +11,7 @@ Public Class zClsListado
     Public Class VarTrabajo
         Public Ancho As Integer
         Public Ralla As String
+        Public Linea As String
     End Class
 
     Public Class ClsDatosListado
