@@ -578,7 +578,7 @@ Partial Public Module ReportFactory
                 ' SalesReports2.ArticleSalesReport is not the same class as
                 ' SalesReports.ArticleSalesReport used for Kind1074. Dropping or changing the
                 ' namespace would build the other listing.
-                report = CreateReport(GetType(SalesReports2.ArticleSalesReport), kind)
+                report = CreateReport(GetType(SalesReports.ArticleSalesReport), kind)
             Case ReportKind.Kind250
                 report = CreateReport(GetType(SalesReports2.ClientFollowUpReport), kind)
             Case ReportKind.Kind251
@@ -855,7 +855,7 @@ Partial Public Module ReportFactory
             Case ReportKind.Kind1017
                 report = CreateReport(GetType(SalesReports.Report1017), kind)
             Case ReportKind.Kind1018
-                report = CreateReport(GetType(SalesReports.Report1018), kind)
+                report = CreateReport(GetType(SalesReports.TerminalDailySalesReport), kind)
             Case ReportKind.Kind1019
                 report = CreateReport(GetType(SalesReports.Report1019), kind)
             Case ReportKind.Kind1020
