@@ -100,7 +100,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If DocumentLookup.fpz(documento.guc.Serie, documento.guc.Numero).Item1 Then
+        If DocumentLookup.DocumentoSustituido(documento.guc.Serie, documento.guc.Numero).Item1 Then
             MessageBoxError(Traduc(22470), False, False)
             Return False
         End If

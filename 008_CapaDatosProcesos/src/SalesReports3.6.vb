@@ -332,7 +332,7 @@ Partial Public Class SalesReports3
             End If
 
             ' The title, dates and shift are printed whatever terminal option was chosen.
-            ImpresionGeneral.EscribirTexto(TituloListado())
+            ImpresionGeneral.EscribirTexto(TituloListado)
 
             ImpresionGeneral.EscribirTexto(Traducs.Traducs.Traduc(6511) & " : " & CDate(Parametro("FechaInicial")))
 
