@@ -562,7 +562,7 @@ ClienteSinPoblacion:
                     ' is set.
                     If CrearClientesSinFormasDePago Then
                         NuF.Nuevo(FRDF(12)) ' Graba la forma de pago y no se inscribe el usuario
-                        NuF.DTCf.Descripcion = String.Format(Traduc(7834), FRDF(12))
+                        NuF.Datos.Descripcion = String.Format(Traduc(7834), FRDF(12))
                         NuF.RellenaNulosCabecera()
                         If NuF.Grabar(False, True, True, True) Then
                             DFRFP = TDPF.NewFormasDePagoRow

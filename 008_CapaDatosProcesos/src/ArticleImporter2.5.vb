@@ -258,7 +258,7 @@ Partial Public Class ArticleImporter2
                 If drFP Is Nothing Then
                     If provCrearFP = True Then
                         btFP.Nuevo(fp)
-                        btFP.dtFP.Descripcion = String.Format(Traduc(7834), fp.ToString)
+                        btFP.Datos.Descripcion = String.Format(Traduc(7834), fp.ToString)
                         btFP.RellenaNulosCabecera()
                         If btFP.Grabar(False, True, True, True) Then
                             ' The new payment method is cached here for the same reason: later

@@ -40,7 +40,7 @@ Partial Public Class OrderEntry
         ' Each block differs only in the slot number used for Forma_PagoN, qga and the
         ' SecondDocumentIndex comparison, so a change to the rule must be made in all ten.
         If _configuration.TerminalSettings.Forma_Pago1 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago1)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago1)
             sSerie = ConfigContext.qga(1)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 1 Then
@@ -59,7 +59,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago2 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago2)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago2)
             sSerie = ConfigContext.qga(2)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 2 Then
@@ -75,7 +75,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago3 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago3)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago3)
             sSerie = ConfigContext.qga(3)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 3 Then
@@ -91,7 +91,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago4 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago4)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago4)
             sSerie = ConfigContext.qga(4)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 4 Then
@@ -107,7 +107,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago5 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago5)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago5)
             sSerie = ConfigContext.qga(5)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 5 Then
@@ -123,7 +123,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago6 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago6)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago6)
             sSerie = ConfigContext.qga(6)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 6 Then
@@ -139,7 +139,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago7 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago7)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago7)
             sSerie = ConfigContext.qga(7)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 7 Then
@@ -155,7 +155,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago8 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago8)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago8)
             sSerie = ConfigContext.qga(8)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 8 Then
@@ -171,7 +171,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago9 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago9)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago9)
             sSerie = ConfigContext.qga(9)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 9 Then
@@ -187,7 +187,7 @@ Partial Public Class OrderEntry
         End If
 
         If _configuration.TerminalSettings.Forma_Pago10 <> 0 Then
-            formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago10)
+            formaPago = PaymentFormNames.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago10)
             sSerie = ConfigContext.qga(10)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 10 Then

@@ -233,10 +233,10 @@ Partial Public Class SalesReports3
                         Concepto = rTurno.Concepto
                         ' Voucher payment types get a suffix. This can push the concept past the
                         ' column width, which the split below handles.
-                        If PaymentFormNames.TiposFP(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValesVentasEmitidos Then
+                        If PaymentFormNames.TipoDeFormaPagoEspecial(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValesVentasEmitidos Then
                             Concepto = Concepto & " Vales Emitidos"
                         End If
-                        If PaymentFormNames.TiposFP(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValesRecibidos Then
+                        If PaymentFormNames.TipoDeFormaPagoEspecial(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValesRecibidos Then
                             Concepto = Concepto & " Vales Recibidos"
                         End If
 

@@ -97,7 +97,7 @@ Partial Public Class SyleNexPublisher
             If Not paymentForms.HayDatos() Then
                 Return "Forma de pago no configurada."
             End If
-            If paymentForms.aiit.Tipo_FP <> 13D Then
+            If paymentForms.Datos.Tipo_FP <> 13D Then
                 Return "La forma de pago configurada no es de tipo 'Pasarela Web'"
             End If
             Dim gatewayConfig As DsConfigPasarelaPago.Config_VisaPaylinkRow = GatewayConfigData.agtf(CapaUtil.zClsAplicacion.TerminalPorDefecto)
@@ -106,7 +106,7 @@ Partial Public Class SyleNexPublisher
             End If
             ' A Tipo_Pasarela_Web value outside 0 to 3 leaves the gateway type as None without an
             ' error.
-            Select Case paymentForms.aiit.Tipo_Pasarela_Web
+            Select Case paymentForms.Datos.Tipo_Pasarela_Web
                 Case 0D
                     _gatewayType = WebLink_Comandos_InOut.EnumPaymentGatewayType.None
                 Case 1D
