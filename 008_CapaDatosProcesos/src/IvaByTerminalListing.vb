@@ -327,7 +327,7 @@ Partial Public Class SalesReports3
                 m_clsImpresionGeneral.EscribirTexto(" ")
             Next
 
-            ' The overall summary prints only when there are at least two terminals (n > 0). azdg
+            ' The overall summary prints only when there are at least two terminals (n > 0). dtResumenIvaClienteTotal
             ' is read unfiltered.
             If n > 0 Then
                 m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString("TOTAL GENERAL", Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))

@@ -12,7 +12,7 @@ Partial Public Class SalesReports3
 
         ''' <summary>
         ''' Writes the whole listing through xImpresoraGeneral, with one section per distinct
-        ''' terminal found in azdk.
+        ''' terminal found in DtDocIvaFac.
         ''' </summary>
         Protected Overrides Sub ImprimirListado(xVartrabajo As VarTrabajo, xImpresora As PrintSettings, xImpresoraGeneral As zClsImpresionGeneral)
             Dim xRs As DsInformesPuente.DtDocIvaFacRow
@@ -336,7 +336,7 @@ Partial Public Class SalesReports3
             Next
 
 
-            ' Items > 0 means at least two terminals. azdm is read unfiltered, and its TOTAL
+            ' Items > 0 means at least two terminals. DtResumenIva_Total is read unfiltered, and its TOTAL
             ' column is Numerico2 plus Numerico3.
             If Items > 0 Then
                 xImpresoraGeneral.EscribirTexto(sString("TOTAL GENERAL", xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))

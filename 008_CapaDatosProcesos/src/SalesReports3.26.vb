@@ -389,7 +389,7 @@ Partial Public Class SalesReports3
 
                 ' FormaPago is used as an array index, so it must be between 1 and 99. Lines with
                 ' FormaPago 0 and lines of other shifts are skipped. A repeated FormaPago
-                ' overwrites the arrays but still adds its own row to azek.
+                ' overwrites the arrays but still adds its own row to TablaIvas.
                 For Each drFila In oCierre.Lin(4).Select("", "Linea")
                     If drFila.Turno = iTurno AndAlso drFila.FormaPago <> 0 Then
                         ' The form code itself is stored so that a value above 0 marks the form as

@@ -9,7 +9,7 @@ Partial Public Class SalesReports3
 
 
     ''' <summary>
-    ''' Prints one cash summary block per distinct terminal found in azfg, then a single closing
+    ''' Prints one cash summary block per distinct terminal found in DtListado, then a single closing
     ''' line after all terminals.
     ''' </summary>
     Public Class CashSummaryReport
@@ -330,7 +330,7 @@ Partial Public Class SalesReports3
     End Class
 
     ''' <summary>
-    ''' Loads home-delivery documents per driver into azfj for the delivery listing.
+    ''' Loads home-delivery documents per driver into DtAlbaranesNuevo for the delivery listing.
     ''' </summary>
     Public Class DeliveryDataLoader
         Inherits ParameterListing
@@ -396,7 +396,7 @@ Partial Public Class SalesReports3
             For Each drO In DtLiquidacionSdo.Select
                 ' The document number is derived from the series and number of the header row.
                 Dim NumDoc As Decimal = DocumentoVenta.gzl(drO.Serie, drO.Numero)
-                ' Each fetched header adds one row to azfj; the last four arguments are always 0,
+                ' Each fetched header adds one row to DtAlbaranesNuevo; the last four arguments are always 0,
                 ' "" and 0.
                 DtAlbaranesNuevo.AddDtAlbaranesNuevoRow(drO.Total_Con_Propina, drO.Fecha, drO.Numero_Documento, drO.Numero, drO.Repartidor, drO.Nombre, drO.Serie, NumDoc, 0, "", 0)
             Next

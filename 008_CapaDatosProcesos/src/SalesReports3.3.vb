@@ -4,7 +4,7 @@ Partial Public Class SalesReports3
 
     ''' <summary>
     ''' Prints complimentary items per employee: company header, period, terminal range, two lines
-    ''' per row of azbs, then totals.
+    ''' per row of TablaGeneral, then totals.
     ''' </summary>
     Public Class InvitationsByEmployee
         Inherits ParameterListing

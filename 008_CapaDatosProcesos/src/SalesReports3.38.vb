@@ -194,7 +194,7 @@ Public Class SalesReports3
 
         ''' <summary>
         ''' The filter is built first, then one query groups the rows, and then a control break
-        ''' merges them into azgp.
+        ''' merges them into TablaGeneral.
         ''' </summary>
         Protected Overrides Sub GenerarDatos()
             Dim TablaDocs As New CapaDatosProcesos.DsInformes.DtDocCabe4DataTable()
@@ -484,7 +484,7 @@ Public Class SalesReports3
 
             ' Fin de los filtros.
             AsignarParametro("DescParam", DescFiltros, True)
-            ' The same azgp table feeds both the main listing and the xResumen2 sublisting.
+            ' The same TablaGeneral table feeds both the main listing and the xResumen2 sublisting.
             EnlazarListado(TablaGeneral)
             EnlazarSublistado("xResumen2", TablaGeneral)
 

@@ -13,7 +13,7 @@ Partial Public Class SalesReports3
         Inherits ParameterListing
 
         ''' <summary>
-        ''' Writes the company header, filters and numbering, then one block per row of azgq with
+        ''' Writes the company header, filters and numbering, then one block per row of Dt with
         ''' per-type amounts, and finally overall totals per type and a grand total.
         ''' </summary>
         Protected Overrides Sub ImprimirListado(trabajo As zClsListado.VarTrabajo, config As PrintSettings, impresora As zClsImpresionGeneral)
@@ -134,7 +134,7 @@ Partial Public Class SalesReports3
 
                 If fila.Numerico2 <> 0 Then
                     datosEscribir = sDecimal(fila.Numerico2, TipoDecimales.Cantidades, 2)
-                    ' When azgr is set, the label is fixed text and is not translated.
+                    ' When _FacturasEnListado is set, the label is fixed text and is not translated.
                     If _FacturasEnListado Then
                         sDato = sString("TICKETS MESAS (Incluye FM)", 22, TipoAlineado.Izquierda)
                     Else
@@ -336,7 +336,7 @@ Partial Public Class SalesReports3
             Agr2 = "Num_Concepto, " & " Entrada_Salida"   'el agrupamiento , s campos distintos q tienen agregacion
             ' Concept 999 is left out of the grouped listing.
             s = sCondicion & " AND Num_Concepto <> " & 999
-            ' Entry and exit amounts are summed per concept and direction into azgt.
+            ' Entry and exit amounts are summed per concept and direction into TablaCajaLin.
             Ta.fillMasivo(TablaCajaLin, Agr, tabla, s, "Num_Concepto", False, True, Agr2)
 
             For Each FilaDSubF In TablaCajaLin.Select

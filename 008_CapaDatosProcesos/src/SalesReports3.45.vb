@@ -15,8 +15,8 @@ Public Class SalesReports3
         Private DsInf3 As New DsInformes.FpDataTable
 
         ''' <summary>
-        ''' Fills azhr with one total row per document type, azho with the VAT rates of each type,
-        ''' azhq with cash lines and azhp with payment-method rows, then binds them. OpcionListar
+        ''' Fills DsInf1 with one total row per document type, DsIVA with the VAT rates of each type,
+        ''' DsCajaLineas with cash lines and DsInf3 with payment-method rows, then binds them. OpcionListar
         ''' picks the terminal filter: 'T' uses the terminal range directly, while 'L' and 'G' build
         ''' a list from that range.
         ''' </summary>
@@ -366,7 +366,7 @@ Public Class SalesReports3
 
             'Restricción que no recupere las lineas de facturación.
             Dim xWhereCajaLineas As String = ""
-            ' azhq takes every concept except 999 and is bound unchanged as the xResumenCaja
+            ' DsCajaLineas takes every concept except 999 and is bound unchanged as the xResumenCaja
             ' sub-report.
             xWhereCajaLineas = xWhere & " AND Num_Concepto <> " & 999
 
@@ -384,7 +384,7 @@ Public Class SalesReports3
             xSelect = "*"
             xFrom = "Caja_Lineas"
             Dim xWhereCajaLineasRes As String = ""
-            ' Only these concepts feed the payment-method summary in azhp.
+            ' Only these concepts feed the payment-method summary in DsInf3.
             xWhereCajaLineasRes = xWhere & " AND (Num_Concepto <= 101 OR Num_Concepto = 106)"
 
             Ta.FillMasivo(xCaja_Lineas, xSelect, xFrom, xWhereCajaLineasRes, "FormaPago", False, True, "")

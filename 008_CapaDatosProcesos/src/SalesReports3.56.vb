@@ -15,8 +15,8 @@ Partial Public Class SalesReports3
 #Region "General"
 
         ''' <summary>
-        ''' Fills azjo with the filtered documents, azjp with per-terminal tax-rate summaries and
-        ''' azjq with per-terminal payment summaries. It then binds them as the report and its
+        ''' Fills TablaCabeceras with the filtered documents, TablaResumenIva with per-terminal tax-rate summaries and
+        ''' TablaResumenFp with per-terminal payment summaries. It then binds them as the report and its
         ''' ResumenIva and ResumenFP subreports.
         ''' </summary>
         Protected Overrides Sub GenerarDatos()

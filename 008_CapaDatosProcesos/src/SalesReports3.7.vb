@@ -152,7 +152,7 @@ Partial Public Class SalesReports3
                     impresion.EscribirTexto(trabajo.Ralla)
                 End If
 
-                ' The first column follows the same aayd choice as the heading, a numeric code
+                ' The first column follows the same CodigoODescripcion choice as the heading, a numeric code
                 ' when 1 and the Cadena1 text when 2.
                 If CodigoODescripcion = 1 Then s1 = zFormatStr.sDecimal(fila.Numerico3, zFormatStr.TipoDecimales.Entero, 0, True, False, anchoTo, zFormatStr.TipoAlineado.Izquierda)
                 If CodigoODescripcion = 2 Then s1 = zFormatStr.sString(fila.Cadena1, anchoTo, zFormatStr.TipoAlineado.Izquierda)

@@ -163,7 +163,7 @@ Partial Public Class SalesReports3
                     ini.EscribirTexto(sw & "    " & Traduc(3529) & "  " & Traduc(3370))
                     ini.EscribirTexto(v.Ralla)
                 End If
-                ' aayd 1 prints the numeric field Numerico3 and aayd 2 prints the text field
+                ' CodigoODescripcion 1 prints the numeric field Numerico3 and CodigoODescripcion 2 prints the text field
                 ' Cadena1, each ancho2 wide.
                 If CodigoODescripcion = 1 Then imp = CapaUtil.zFormatStr.sDecimal(ventasRow.Numerico3, 0, 0, True, False, ancho2, 0)
                 If CodigoODescripcion = 2 Then imp = CapaUtil.zFormatStr.sString(ventasRow.Cadena1, ancho2, 0)

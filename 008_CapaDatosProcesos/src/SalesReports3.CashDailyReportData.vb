@@ -3,15 +3,15 @@ Imports Traducs.Traducs
 
 Partial Public Class SalesReports3
     ''' <summary>
-    ''' Per-terminal cash listing. For each terminal found in azfu it prints a heading and the sales
-    ''' lines, with date, group and family breaks and a total. It then prints the azfv rows of the
+    ''' Per-terminal cash listing. For each terminal found in ListingTable it prints a heading and the sales
+    ''' lines, with date, group and family breaks and a total. It then prints the PaymentSummaryTable rows of the
     ''' same terminal with their own total.
     ''' </summary>
     Public Class CashDailyReportData
         Inherits ParameterListing
         ''' <summary>
-        ''' An empty azfu prints only the company header and the closing line. A terminal that
-        ''' appears only in azfv is never listed.
+        ''' An empty ListingTable prints only the company header and the closing line. A terminal that
+        ''' appears only in PaymentSummaryTable is never listed.
         ''' </summary>
         Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
             ' Control de rupturas
@@ -161,7 +161,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(3794) + "                 " + Traduc(3370))
                 ' Bucle de lineas.
                 ImporteTotal = 0
-                ' azfv is read in its own order and filtered by terminal. Its total is kept apart
+                ' PaymentSummaryTable is read in its own order and filtered by terminal. Its total is kept apart
                 ' from the sales total printed above.
                 For Each CAB2s In PaymentSummaryTable
                     If CAB2s.Terminal = a_Terminales(k) Then

@@ -3,7 +3,7 @@ Imports Traducs.Traducs
 
 Partial Public Class SalesReports3
     ''' <summary>
-    ''' Credit-note listing per terminal. Each document in azfw prints its number, base, VAT, total
+    ''' Credit-note listing per terminal. Each document in TablaDocumentos prints its number, base, VAT, total
     ''' and print count, with its reason below when one is set. Base, VAT and total sums close each
     ''' terminal block.
     ''' </summary>
@@ -57,7 +57,7 @@ Partial Public Class SalesReports3
             Dim iIndexFa As Integer = -1
             Dim TerminalAnterior As Decimal = -1
             Dim a_Terminales As Decimal() = Nothing
-            ' Terminals are taken in azfw order without sorting, so rows must arrive grouped by
+            ' Terminals are taken in TablaDocumentos order without sorting, so rows must arrive grouped by
             ' Terminal. A terminal whose rows are split is added twice and its block prints twice.
             For Each CAB In TablaDocumentos
                 If CAB.Terminal <> TerminalAnterior Then
@@ -95,7 +95,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 oS.EscribirTexto(Traduc(5032) + "                " + Traduc(4068) + "   " + NombreImpuesto + "     " + Traduc(3777) + " R")
                 oS.EscribirTexto(VarTrabajo.Ralla)
-                ' All of azfw is read again for each terminal, and only rows of the current one
+                ' All of TablaDocumentos is read again for each terminal, and only rows of the current one
                 ' are printed and summed.
                 For Each CAB In TablaDocumentos
                     If CAB.Terminal = a_Terminales(k) Then

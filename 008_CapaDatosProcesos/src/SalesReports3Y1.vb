@@ -5,7 +5,7 @@ Imports CapaUtil
 Partial Public Class SalesReports3
 
     ''' <summary>
-    ''' Prints the cash summary: optional company block, filter header, one line per row of azcw,
+    ''' Prints the cash summary: optional company block, filter header, one line per row of TablaGeneral,
     ''' then the totals.
     ''' </summary>
     Public Class CashReportPrinter
@@ -312,8 +312,8 @@ Partial Public Class SalesReports3
 
                 Next
 
-                ' A terminal is written to azcz only when its electronic-money outflow is
-                ' non-zero; azdb then turns True.
+                ' A terminal is written to IngresosBancarios only when its electronic-money outflow is
+                ' non-zero; HayIngresosBancarios then turns True.
                 If i_Terminal <> 0 Then
 
                     CadenaTermianl = TerminalMaintenanceValidator.akeb(iTerminales_Double(liTer))
