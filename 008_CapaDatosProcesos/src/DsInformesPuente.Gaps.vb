@@ -277,6 +277,8 @@ Partial Public Class DsInformesPuente
 
         Private columnFecha As Global.System.Data.DataColumn
 
+        Private columnNumero As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DtFPContabilidad"
@@ -331,6 +333,12 @@ Partial Public Class DsInformesPuente
             End Get
         End Property
 
+        Public ReadOnly Property NumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumero
+            End Get
+        End Property
+
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
             Get
@@ -356,9 +364,9 @@ Partial Public Class DsInformesPuente
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddDtFPContabilidadRow(ByVal Pago_Aplazado As Boolean, ByVal Forma_Pago As Decimal, ByVal Importe_Pago As Decimal, ByVal Serie As String, ByVal Fecha As Date) As DtFPContabilidadRow
+        Public Overloads Function AddDtFPContabilidadRow(ByVal Pago_Aplazado As Boolean, ByVal Forma_Pago As Decimal, ByVal Importe_Pago As Decimal, ByVal Serie As String, ByVal Fecha As Date, ByVal Numero As Decimal) As DtFPContabilidadRow
             Dim rowDtFPContabilidadRow As DtFPContabilidadRow = CType(Me.NewRow,DtFPContabilidadRow)
-            Dim columnValuesArray() As Object = New Object() {Pago_Aplazado, Forma_Pago, Importe_Pago, Serie, Fecha}
+            Dim columnValuesArray() As Object = New Object() {Pago_Aplazado, Forma_Pago, Importe_Pago, Serie, Fecha, Numero}
             rowDtFPContabilidadRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowDtFPContabilidadRow)
             Return rowDtFPContabilidadRow
@@ -380,6 +388,7 @@ Partial Public Class DsInformesPuente
             Me.columnImporte_Pago = MyBase.Columns("Importe_Pago")
             Me.columnSerie = MyBase.Columns("Serie")
             Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnNumero = MyBase.Columns("Numero")
         End Sub
 
         Private Sub InitClass()
@@ -393,6 +402,8 @@ Partial Public Class DsInformesPuente
             MyBase.Columns.Add(Me.columnSerie)
             Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnFecha)
+            Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumero)
         End Sub
 
         Public Function NewDtFPContabilidadRow() As DtFPContabilidadRow
@@ -507,6 +518,19 @@ Partial Public Class DsInformesPuente
             End Set
         End Property
 
+        Public Property Numero() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtFPContabilidad.NumeroColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Numero' in table 'DtFPContabilidad' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtFPContabilidad.NumeroColumn) = value
+            End Set
+        End Property
+
         Public Function IsPago_AplazadoNull() As Boolean
             Return Me.IsNull(Me.tableDtFPContabilidad.Pago_AplazadoColumn)
         End Function
@@ -545,6 +569,14 @@ Partial Public Class DsInformesPuente
 
         Public Sub SetFechaNull()
             Me(Me.tableDtFPContabilidad.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNumeroNull() As Boolean
+            Return Me.IsNull(Me.tableDtFPContabilidad.NumeroColumn)
+        End Function
+
+        Public Sub SetNumeroNull()
+            Me(Me.tableDtFPContabilidad.NumeroColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class

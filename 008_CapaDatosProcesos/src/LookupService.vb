@@ -42,7 +42,7 @@ Public Module LookupService
 
     ''' <summary>A key of the TPV keyboards: its function.</summary>
     Public Sub BuscarBoton(ByRef Valor As String, ByRef Cancelado As Boolean)
-        Dim Fila As DataRow = Elegir("BotoneraTPV", "DISTINCT Funcion,Texto1", "Funcion IS NOT NULL", Cancelado)
+        Dim Fila As DataRow = Elegir("BotoneraTPV", "Funcion,Texto1", "Funcion IS NOT NULL", Cancelado)
         If Fila IsNot Nothing Then Valor = CStr(Fila(0))
     End Sub
 

@@ -91,7 +91,9 @@ Partial Public Class ParameterListing
         Dim Imp As New zClsImpresionGeneral(Impresora.Impresora)
         Imp.IniciarDocumento()
         ImprimirListado(New VarTrabajo, Impresora, Imp)
-        Imp.FinalizarDocumento(CInt(Val(Impresora.Impresora.Lineas_Salto_Final)))
+        Dim Saltos As Integer = 0
+        If Not Impresora.Impresora.IsNull("Lineas_Salto_Final") Then Saltos = CInt(Val(Impresora.Impresora.Lineas_Salto_Final))
+        Imp.FinalizarDocumento(Saltos)
     End Sub
 
     ''' <summary>
