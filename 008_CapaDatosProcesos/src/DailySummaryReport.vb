@@ -4,6 +4,11 @@ Partial Public Class SalesReports3
     ''' <summary> SPOO_VentasTGresumen </summary>
     Partial Public Class DailySummaryReport
         Inherits ParameterListing
+        Private AxfSqlDs As New DsInformes.GeneralDataTable
+        Private AxfSqlDsIvas As New DsInformes.IvaDataTable
+        Private AxfSqlDsFp As New DsInformes.FpDataTable
+        Private _LHayPropina As Boolean
+        Private _Propina As Decimal
 
         ''' <summary>
         ''' Fills three datasets (one row per document type, the VAT breakdown by rate within each
@@ -141,7 +146,7 @@ Partial Public Class SalesReports3
                                 ' Numbers breakdown rows across all types and is never reset.
                                 IvasParaDesglosar = IvasParaDesglosar + 1
                                 AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
-                                                           TipoDocumento, 0, 0, ValorNo, "", "",
+                                                           TipoDocumento, 0, 0, NombreImpuesto, "", "",
                                                            0)
                             End If
                         Next
@@ -269,7 +274,7 @@ Partial Public Class SalesReports3
                     If vBaseImponible(I) <> 0 Then
                         IvasParaDesglosar = IvasParaDesglosar + 1
                         AxfSqlDsIvas.AxWhatsTicketIvas(IvasParaDesglosar, zSQL.FechaMinima, vSumaIvas(I), vBaseImponible(I), vSumaCuotas(I),
-                                                   TipoDocumento, 0, 0, ValorNo, "", "",
+                                                   TipoDocumento, 0, 0, NombreImpuesto, "", "",
                                                    0)
                     End If
                 Next
@@ -380,7 +385,7 @@ Partial Public Class SalesReports3
             If ParametroSQL("HayQueNumerarDos") = True Then
                 Dim NumeroCalculado As Decimal
                 ' Uses only the start of the terminal and date ranges together with the shift.
-                NumeroCalculado = NumberingService.Numeracion(ShiftCalculator.NumberingKind.General, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), ParametroDec("Turno"))
+                NumeroCalculado = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenDiario, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), ParametroDec("Turno"))
                 ' When the result is not positive, Numeracion and DescNumeracion are not assigned
                 ' here.
                 If NumeroCalculado > 0 Then

@@ -80,7 +80,7 @@ Partial Public Class SalesReports3
             strnumerovisible = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(Parametro("TerminalFinal")))
             InforImp.EscribirTexto(strnumerovisible)
 
-            If aaya Then
+            If MostrarHoraImpresion Then
                 InforImp.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString) 'Hora de la impresión
             End If
             ' The number shown comes from the initial terminal only, even when the range covers
@@ -99,7 +99,7 @@ Partial Public Class SalesReports3
             ' Grouping depends on this sort: client and document breaks are found by comparing
             ' each row with the previous one, so rows of one client, and of one note, must be
             ' consecutive.
-            DtFilas = azik.Select("", "Codigo_Cliente,Fecha,Numero_Documento")
+            DtFilas = dtAlbaranesNuevo.Select("", "Codigo_Cliente,Fecha,Numero_Documento")
             Codigo_Cliente = 0
             wNum_Factura = ""
             For I = 0 To DtFilas.Length - 1
@@ -164,9 +164,9 @@ Partial Public Class SalesReports3
                     ' from this row, which opens the next note.
                     Total_Fac = DtSerieVenta.Importe_Pago
                 Else
-                    ' Rows of one note accumulate their payment amounts here. Rows where apqf() is
-                    ' true add nothing to the paid amount.
-                    If Not DtSerieVenta.apqf() Then Total_Fac = Total_Fac + DtSerieVenta.Importe_Pago
+                    ' Rows of one note accumulate their payment amounts here. Rows with no Importe_Pago
+                    ' add nothing to the paid amount.
+                    If Not DtSerieVenta.IsImporte_PagoNull() Then Total_Fac = Total_Fac + DtSerieVenta.Importe_Pago
                 End If
 
                 Codigo_Cliente = DtSerieVenta.Codigo_Cliente
@@ -230,7 +230,7 @@ Partial Public Class SalesReports3
             Dim wfp As DsInformes.FpRow
             ' The payment methods are listed in order of Numerico1, which is printed as a
             ' two-character code.
-            For Each wfp In azij.Select("", "Numerico1")
+            For Each wfp In dtAlbaranesNuevoDos.Select("", "Numerico1")
                 LineaL = zFormatStr.sDecimal(wfp.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                 LineaC = zFormatStr.sString(wfp.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
                 LineaB = zFormatStr.sDecimal(wfp.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)

@@ -65,7 +65,7 @@ Partial Public Class SalesReports3
             ' Sorting by Terminal means each distinct value starts one new run, so term ends up
             ' holding the distinct terminals in ascending order. Example: rows 3,1,3,2 give term =
             ' {1,2,3} and n = 2.
-            For Each R2 In azde.Select("", "Terminal")
+            For Each R2 In dtDocIva.Select("", "Terminal")
                 If R2.Terminal <> t Then
                     t = R2.Terminal
                     n += 1
@@ -107,7 +107,7 @@ Partial Public Class SalesReports3
                 FechaT = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(term(y))
                 m_clsImpresionGeneral.EscribirTexto(FechaT)
 
-                If aaya Then
+                If MostrarHoraImpresion Then
                     '''' Se Imprime la hora
                     m_clsImpresionGeneral.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
@@ -120,13 +120,13 @@ Partial Public Class SalesReports3
                 End If
 
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
-                m_clsImpresionGeneral.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %    " & aayk & "    " & Traduc(3777))
+                m_clsImpresionGeneral.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %    " & NombreImpuesto & "    " & Traduc(3777))
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
                 Dim I As Integer
                 Dim ImprimirFecha As Boolean = False
 
                 ' Only this terminal's rows, with no sort order given.
-                For Each R In azde.Select("Terminal = " & term(y))
+                For Each R In dtDocIva.Select("Terminal = " & term(y))
                     ' A change of Fecha flushes the day accumulated so far before this row is
                     ' added. Rows with the same Fecha must arrive together, because a date that
                     ' reappears later prints as a second day block.
@@ -307,14 +307,14 @@ Partial Public Class SalesReports3
                 m_clsImpresionGeneral.EscribirTexto(Traduc(3777).ToUpper & "   " & Base & "     " & Iva & " " & Total)
                 m_clsImpresionGeneral.EscribirTexto(Recor.Ralla)
 
-                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & aayk, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
+                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & NombreImpuesto, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
                 m_clsImpresionGeneral.EscribirTexto(" ")
-                m_clsImpresionGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     " & "TOTAL")
+                m_clsImpresionGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     " & "TOTAL")
 
                 Dim R3 As DsInformes.IvaRow
                 ' Per-rate summary for this terminal, ordered by rate (Numerico1). The rate is
                 ' rounded to 2 decimals. Total is Numerico2 + Numerico3.
-                For Each R3 In azdf.Select("Terminal = " & term(y), "Numerico1")
+                For Each R3 In dtResumenIva.Select("Terminal = " & term(y), "Numerico1")
                     Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 5, _
                     CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     Base = zFormatStr.sDecimal(R3.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
@@ -327,15 +327,15 @@ Partial Public Class SalesReports3
                 m_clsImpresionGeneral.EscribirTexto(" ")
             Next
 
-            ' The overall summary prints only when there are at least two terminals (n > 0). azdg
+            ' The overall summary prints only when there are at least two terminals (n > 0). dtResumenIvaClienteTotal
             ' is read unfiltered.
             If n > 0 Then
                 m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString("TOTAL GENERAL", Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
-                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & aayk, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
+                m_clsImpresionGeneral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6118) & NombreImpuesto, Recor.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
                 m_clsImpresionGeneral.EscribirTexto(" ")
-                m_clsImpresionGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     " & "TOTAL")
+                m_clsImpresionGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     " & "TOTAL")
 
-                For Each R3 As DsInformes.IvaRow In azdg.Select()
+                For Each R3 As DsInformes.IvaRow In dtResumenIvaClienteTotal.Select()
                     Cuota = CapaUtil.zFormatStr.sDecimal(R3.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 5, _
                     CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                     Base = zFormatStr.sDecimal(R3.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)

@@ -5,6 +5,9 @@ Partial Public Class SalesReports3
 
     Partial Public Class ListingDataSource
         Inherits ParameterListing
+        Private TablaCabeceras As New DsInformesPuente.DtDocCabe1DataTable
+        Private TablaResumenIva As New DsInformes.IvaDataTable
+        Private TablaResumenFp As New DsInformes.FpDataTable
 
 
         ''' <summary>
@@ -91,7 +94,7 @@ Partial Public Class SalesReports3
             ' Builds the list of distinct terminals by watching for a change in Terminal. This
             ' gives one entry per terminal only because the loader orders the rows by Terminal.
             ' TerminalActual starts at -1, so the first row always opens an entry.
-            For Each DtLinea In DtDocumentos
+            For Each DtLinea In TablaCabeceras
 
                 If DtLinea.Terminal <> TerminalActual Then
                     TerminalActual = DtLinea.Terminal
@@ -131,7 +134,7 @@ Partial Public Class SalesReports3
                 CodTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(ArrayTerm(IndiceTerm))
 
                 zClsImp.EscribirTexto(CodTerminal)
-                If Comprobar_Fiscal Then
+                If MostrarHoraImpresion Then
                     zClsImp.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString) 'Hora
                 End If
 
@@ -143,11 +146,11 @@ Partial Public Class SalesReports3
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
 
                 Texto = Traduc(5032) & "                "
-                Texto = Texto & Traduc(4068) & "   " & monedero & "     " & Traduc(3777) & " R " & Traduc(4189)
+                Texto = Texto & Traduc(4068) & "   " & NombreImpuesto & "     " & Traduc(3777) & " R " & Traduc(4189)
                 zClsImp.EscribirTexto(Texto)
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
 
-                For Each DtLinea In DtDocumentos
+                For Each DtLinea In TablaCabeceras
                     If DtLinea.Terminal = ArrayTerm(IndiceTerm) Then
 
                         'Ponemos Cabecera Fecha
@@ -215,15 +218,15 @@ Partial Public Class SalesReports3
                 'Tipos de IVA
                 'Impresion Titulo de listado
                 zClsImp.EscribirTexto(VarTrabajo.Ralla)
-                sBase = zFormatStr.sString(Traduc(6121) & monedero, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
+                sBase = zFormatStr.sString(Traduc(6121) & NombreImpuesto, VarTrabajo.Ancho, zFormatStr.TipoAlineado.Centro)
                 zClsImp.EscribirTexto(sBase)
                 zClsImp.EscribirTexto(" ")
-                sIVA = "% " & NombreImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & monedero
+                sIVA = "% " & NombreImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto
                 zClsImp.EscribirTexto(sIVA)
 
                 ' Summary rows carry the terminal they were built for, so each section shows only
                 ' its own rates.
-                For Each DtlTipoIva As DsInformes.IvaRow In DtResumenIva
+                For Each DtlTipoIva As DsInformes.IvaRow In TablaResumenIva
                     If DtlTipoIva.Terminal = ArrayTerm(IndiceTerm) Then
                         sBase = zFormatStr.sDecimal(DtlTipoIva.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                         sIVA = zFormatStr.sDecimal(DtlTipoIva.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
@@ -245,7 +248,7 @@ Partial Public Class SalesReports3
                 dTotBase = 0
                 dTotIVA = 0
 
-                For Each TotalPago As DsInformes.FpRow In DtResumenFp
+                For Each TotalPago As DsInformes.FpRow In TablaResumenFp
                     If TotalPago.Terminal = ArrayTerm(IndiceTerm) Then
                         sBase = zFormatStr.sDecimal(TotalPago.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2, zFormatStr.TipoAlineado.Izquierda)
                         sIVA = zFormatStr.sString(TotalPago.Cadena1, 20, zFormatStr.TipoAlineado.Izquierda)
@@ -286,6 +289,9 @@ Partial Public Class SalesReports3
 
     Partial Public Class ListingDataLoader
         Inherits ParameterListing
+        Private DtDocumentos As New DsInformesPuente.DtDocCabe1DataTable
+        Private DtResumenIva As New DsInformes.IvaDataTable
+        Private DtResumenFp As New DsInformes.FpDataTable
 
         ''' <summary>
         ''' Loads the documents for the selected terminals and period. It fills each document's
@@ -425,7 +431,7 @@ Partial Public Class SalesReports3
                 If TerminalActual <> 0 And DtLinea.Terminal <> TerminalActual Then
                     For IvaP = 0 To 99
                         ' Only rate slots with a nonzero accumulated base become summary rows.
-                        If TotalesFp(IvaP) <> 0 Then DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, monedero, " ", " ", TerminalActual)
+                        If TotalesFp(IvaP) <> 0 Then DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, NombreImpuesto, " ", " ", TerminalActual)
                     Next
                     For IvaP = 0 To 99
                         TotalesIva(IvaP) = 0
@@ -579,7 +585,7 @@ Partial Public Class SalesReports3
             'De salida
             For IvaP = 0 To 99
                 If TotalesFp(IvaP) <> 0 Then
-                    DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, monedero, " ", " ", TerminalActual)
+                    DtResumenIva.AddIvaRow(IvaP, zSQL.FechaMinima(), TotalesIva(IvaP), TotalesFp(IvaP), TotalesImporte(IvaP), 0, 0, 0, NombreImpuesto, " ", " ", TerminalActual)
                 End If
             Next
             For Each RowFp In DtFP.Select("Terminal =" & TerminalActual)

@@ -217,7 +217,7 @@ Partial Public Class SalesReports
                     For i = 0 To 99
                         If TotalesIvasT1(i) <> 0 Then
                             ContLineasIVAS = ContLineasIVAS + 1
-                            DtIvas.AddIvaRow(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
+                            DtIvas.AddIvaRow(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, NombreImpuesto, "", "", TerminalAnt)
                         End If
                     Next
                     For i = 0 To 99
@@ -249,9 +249,9 @@ Partial Public Class SalesReports
                 End If
                 DiaSemana = CType(drC.Tipo, Integer)
                 TerminalAnt = drC.Terminal
-                ' The terminal description goes out as the end text only when apiw is False. The
+                ' The terminal description goes out as the end text only when it has one. The
                 ' last row of a group decides it.
-                If drC.apiw = False Then
+                If drC.IsDescripcionNull = False Then
                     MensajeFinTicket = drC.Descripcion
                 Else
                     MensajeFinTicket = ""
@@ -350,7 +350,7 @@ Partial Public Class SalesReports
                 For i = 0 To 99
                     If TotalesIvasT1(i) <> 0 Then
                         ContLineasIVAS = ContLineasIVAS + 1
-                        DtIvas.AddIvaRow(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, aayk, "", "", TerminalAnt)
+                        DtIvas.AddIvaRow(ContLineasIVAS, zSQL.FechaMinima(), IvasPorcentajeT1(i), TotalesIvasT1(i), CuotasIvasT1(i), DiaSemana, 0, 0, NombreImpuesto, "", "", TerminalAnt)
                     End If
                 Next
                 For i = 0 To 99

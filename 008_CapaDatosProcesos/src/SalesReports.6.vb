@@ -5,6 +5,10 @@ Imports CapaDatos.DsCaja
 Partial Public Class SalesReports
     Partial Public Class CashRegisterReport
         Inherits ParameterListing
+        Private DtInfGeneral As New DsInformes.GeneralDataTable
+        Private DtIVADinamico As New DsInformes.IvaDataTable
+        Private INum As Integer
+        Private VIva As Integer
 
         '----------------------------------------------------------------------------
         ' Graba los datos para IVA. Emite Total Global
@@ -61,7 +65,7 @@ Partial Public Class SalesReports
                             zSQL.FechaMinima, IVA(U), _
                             TotalBase(U), TotalImporteIVA(U), _
                             LineasGrabadas, CInt(TotalArqueo), _
-                            0, Vgcomun, "", "", Terminal)
+                            0, NombreImpuesto, "", "", Terminal)
                         End If
                     Next
                     ' The rate slots are cleared so the next group starts with no rates.
@@ -90,8 +94,8 @@ Partial Public Class SalesReports
                 End If
                 LineasGrabadas = CInt(Fila.Tipo)
                 Terminal = Fila.Terminal
-                ' The group keeps the description of its last row. It is blank when apiw is set.
-                If Not Fila.apiw Then
+                ' The group keeps the description of its last row. It is blank when it has no description.
+                If Not Fila.IsDescripcionNull Then
                     Descripcion = Fila.Descripcion
                 Else
                     Descripcion = ""
@@ -182,7 +186,7 @@ Partial Public Class SalesReports
                 For U = 0 To 99
                     If TotalBase(U) <> 0 Then
                         VIva = VIva + 1
-                        DtIVADinamico.AxGc(VIva, zSQL.FechaMinima, IVA(U), TotalBase(U), TotalImporteIVA(U), LineasGrabadas, CInt(TotalArqueo), 0, Vgcomun, "", "", Terminal)
+                        DtIVADinamico.AxGc(VIva, zSQL.FechaMinima, IVA(U), TotalBase(U), TotalImporteIVA(U), LineasGrabadas, CInt(TotalArqueo), 0, NombreImpuesto, "", "", Terminal)
                     End If
                 Next
                 For U = 0 To 99
@@ -197,6 +201,7 @@ Partial Public Class SalesReports
 
     Partial Public Class CashByPaymentReport
         Inherits ParameterListing
+        Private DtInfTel As New DsInformes.FpDataTable
 
         '----------------------------------------------------------------------------
         ' Grabamos Totales por Formas de Pago
@@ -382,7 +387,7 @@ Partial Public Class SalesReports
                     Terminal = Fila1.Codigo_Local
                     IndiceLocales = IndiceLocales + 1
                     TerminalCod(IndiceLocales) = Terminal
-                    TerminalDes(IndiceLocales) = LocalNameResolver.aipq(Terminal)
+                    TerminalDes(IndiceLocales) = LocalNameResolver.ObtenerDescripcionLocal(Terminal)
                 End If
             Next
 

@@ -129,13 +129,13 @@ Partial Public Class SalesReports3
                 'buscamos su descripcion 
                 DescripcionTerminal = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Arr_Terminal(Terminal))
                 Impresion.EscribirTexto(DescripcionTerminal)
-                If MostrarHoraListado Then Impresion.EscribirTexto(String.Concat(Traduc(5896), Date.Now.ToLongTimeString))
+                If MostrarHoraImpresion Then Impresion.EscribirTexto(String.Concat(Traduc(5896), Date.Now.ToLongTimeString))
                 If HayQueNumerarTerminales = True Then
                     NumCorTerminal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))
                 End If
                 If HayQueNumerarTurnos = True Then
-                    NumCorTerminal = ShiftCalculator.ObtenerNumeroTurno(ShiftCalculator.NumberingKind.Terminal, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
+                    NumCorTerminal = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
                     Impresion.EscribirTexto(String.Concat(Traduc(5897), CStr(NumCorTerminal)))
                 End If
                 Impresion.EscribirTexto(VarTrabajo.Ralla)
@@ -233,10 +233,10 @@ Partial Public Class SalesReports3
                         Concepto = rTurno.Concepto
                         ' Voucher payment types get a suffix. This can push the concept past the
                         ' column width, which the split below handles.
-                        If PaymentFormNames.TiposFP(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValeEmitido Then
+                        If PaymentFormNames.TipoDeFormaPagoEspecial(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValeEmitido Then
                             Concepto = Concepto & " Vales Emitidos"
                         End If
-                        If PaymentFormNames.TiposFP(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValeRecibido Then
+                        If PaymentFormNames.TipoDeFormaPagoEspecial(rTurno.FormaPago) = CapaUtil.ModTiposTpv.TiposFPEspeciales.ValeRecibido Then
                             Concepto = Concepto & " Vales Recibidos"
                         End If
 

@@ -12,7 +12,7 @@ Partial Public Class SalesReports3
 
         ''' <summary>
         ''' Writes the whole listing through xImpresoraGeneral, with one section per distinct
-        ''' terminal found in azdk.
+        ''' terminal found in DtDocIvaFac.
         ''' </summary>
         Protected Overrides Sub ImprimirListado(xVartrabajo As VarTrabajo, xImpresora As PrintSettings, xImpresoraGeneral As zClsImpresionGeneral)
             Dim xRs As DsInformesPuente.DtDocIvaFacRow
@@ -64,7 +64,7 @@ Partial Public Class SalesReports3
             ' Rows sorted by terminal give a list of distinct terminals. TerminalActual starts at
             ' -1 so the first row always counts as new. Items ends as the last index, or stays -1
             ' when there are no rows, in which case no section prints.
-            For Each xRs In azdk.Select("", "Terminal")
+            For Each xRs In DtDocIvaFac.Select("", "Terminal")
                 If xRs.Terminal <> TerminalActual Then
                     TerminalActual = xRs.Terminal
                     Items = Items + 1
@@ -102,7 +102,7 @@ Partial Public Class SalesReports3
                 InterL = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(Terminales(Idx))
                 xImpresoraGeneral.EscribirTexto(InterL)
 
-                If aaya Then
+                If MostrarHoraImpresion Then
                     xImpresoraGeneral.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
                 End If
 
@@ -115,11 +115,11 @@ Partial Public Class SalesReports3
                 End If
 
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
-                xImpresoraGeneral.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %     " & aayk & "    " & Traduc(3777))
+                xImpresoraGeneral.EscribirTexto(Traduc(3369) & "         " & Traduc(4068) & "    %     " & NombreImpuesto & "    " & Traduc(3777))
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
                 Dim v As Boolean = False
 
-                For Each xRs In azdk.Select("Terminal = " & Terminales(Idx))
+                For Each xRs In DtDocIvaFac.Select("Terminal = " & Terminales(Idx))
                     ' When the date changes between consecutive rows, the previous day's buckets
                     ' are printed and cleared. Days are found only by adjacency, so the rows of
                     ' one date must come together in this selection, or that day prints more than
@@ -317,13 +317,13 @@ Partial Public Class SalesReports3
                 xImpresoraGeneral.EscribirTexto(Traduc(3777) & "     " & Cad3 & " " & Cad4 & " " & Cad5)
                 xImpresoraGeneral.EscribirTexto(xVartrabajo.Ralla)
 
-                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & aayk, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
+                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & NombreImpuesto, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 xImpresoraGeneral.EscribirTexto(" ")
-                xImpresoraGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068).ToUpper() & "      " & Traduc(6122) & " " & aayk)
+                xImpresoraGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068).ToUpper() & "      " & Traduc(6122) & " " & NombreImpuesto)
 
                 ' Per-rate summary for this terminal, ordered by Numerico1, the value shown in the
                 ' % column.
-                For Each rTotFam As DsInformes.IvaRow In azdl.Select("Terminal = " & Terminales(Idx), "Numerico1")
+                For Each rTotFam As DsInformes.IvaRow In DtResumenIva.Select("Terminal = " & Terminales(Idx), "Numerico1")
                     Cad3 = zFormatStr.sDecimal(rTotFam.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cad4 = zFormatStr.sDecimal(rTotFam.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
                     Cad5 = zFormatStr.sDecimal(rTotFam.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
@@ -336,14 +336,14 @@ Partial Public Class SalesReports3
             Next
 
 
-            ' Items > 0 means at least two terminals. azdm is read unfiltered, and its TOTAL
+            ' Items > 0 means at least two terminals. DtResumenIva_Total is read unfiltered, and its TOTAL
             ' column is Numerico2 plus Numerico3.
             If Items > 0 Then
                 xImpresoraGeneral.EscribirTexto(sString("TOTAL GENERAL", xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
-                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & aayk, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
+                xImpresoraGeneral.EscribirTexto(sString(Traduc(6118) & NombreImpuesto, xVartrabajo.Ancho, zFormatStr.TipoAlineado.Centro))
                 xImpresoraGeneral.EscribirTexto(" ")
-                xImpresoraGeneral.EscribirTexto("% " & aayl & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & aayk & "     TOTAL")
-                For Each rTotal As DsInformes.IvaRow In azdm.Select
+                xImpresoraGeneral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto & "     TOTAL")
+                For Each rTotal As DsInformes.IvaRow In DtResumenIva_Total.Select
                     Cad3 = zFormatStr.sDecimal(rTotal.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
                     Cad4 = zFormatStr.sDecimal(rTotal.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)
                     Cad5 = zFormatStr.sDecimal(rTotal.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, Longitud:=10)

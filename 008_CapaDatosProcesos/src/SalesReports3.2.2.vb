@@ -7,6 +7,7 @@ Partial Public Class SalesReports3
     Partial Public Class DepartmentPlusReport2
 
         Inherits ParameterListing
+        Private ReportDataTable As New DsInformes.GeneralDataTable
 
         ''' <summary>
         ''' Writes the whole ticket, not only a heading: company block, filters, lines grouped by
@@ -85,7 +86,7 @@ Partial Public Class SalesReports3
                 oPDE.EscribirTexto(sFiltroVentas)
             End If
 
-            If bAyaTablaInformes Then oPDE.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then oPDE.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             ' hay que imprimir los rangos de albaranes
             If bNumerado Then
@@ -98,7 +99,7 @@ Partial Public Class SalesReports3
             Dim n As Integer = VT.Ancho - 18
 
             Dim sDesPlu As String
-            If vTipImpresion = (3) Then
+            If CodigoODescripcion = (3) Then
                 sDesPlu = Traduc(3428)
             Else
                 sDesPlu = Traduc(5985)
@@ -164,10 +165,10 @@ Partial Public Class SalesReports3
 
                 ' vTipImpresion 3 prints the numeric code Numerico3 and 2 prints the text Cadena1,
                 ' matching the heading chosen above.
-                If vTipImpresion = (3) Then
+                If CodigoODescripcion = (3) Then
                     sCadena = CapaUtil.zFormatStr.sDecimal(CDec(oDr.Numerico3), zFormatStr.TipoDecimales.Basico, 0, True, False, n, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                If vTipImpresion = 2 Then
+                If CodigoODescripcion = 2 Then
                     sCadena = CapaUtil.zFormatStr.sString(CStr(oDr.Cadena1), n, zFormatStr.TipoAlineado.Izquierda)
                 End If
                 'visualizamos acumuladores
@@ -223,7 +224,7 @@ Partial Public Class SalesReports3
             sCadena = CapaUtil.zFormatStr.sString(Traduc(5988), VT.Ancho, zFormatStr.TipoAlineado.Centro)
             oPDE.EscribirTexto(sCadena)
 
-            sCadena = CapaUtil.zFormatStr.sString(Traduc(5989) & Me.PrefijoCierre, VT.Ancho, zFormatStr.TipoAlineado.Centro)
+            sCadena = CapaUtil.zFormatStr.sString(Traduc(5989) & Me.NombreImpuesto, VT.Ancho, zFormatStr.TipoAlineado.Centro)
             oPDE.EscribirTexto(sCadena)
             oPDE.EscribirTexto(" ")
             sCadena = CapaUtil.zFormatStr.sString(Traduc(5900), VT.Ancho, zFormatStr.TipoAlineado.Centro)

@@ -10,6 +10,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DetailedReport
         Inherits ParameterListing
+        Private TablaFamilias As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub ImprimirListado(DatosImpresion As VarTrabajo, Configuracion As PrintSettings, Impresora As zClsImpresionGeneral)
 
@@ -86,7 +87,7 @@ Partial Public Class SalesReports3
                 Impresora.EscribirTexto(Parametro("DescTermFin"))
             End If
 
-            If pImprimirLaHora Then
+            If MostrarHoraImpresion Then
                 Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 

@@ -8,11 +8,14 @@ Partial Public Class SalesReports3
 	''' </summary>
 	Public Class DocumentVatListing
 		Inherits ParameterListing
+		Private TablaDocumentos As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+		Private TablaGeneral As New DsInformes.GeneralDataTable
+		Private TablaIva As New DsInformes.IvaDataTable
 
 #Region "GenerarDatos"
 
 		''' <summary>
-		''' Fills azdv with one row per rate per group and azdu with one row per rate for the whole
+		''' Fills TablaGeneral with one row per rate per group and TablaIva with one row per rate for the whole
 		''' period, then binds both to the report.
 		''' </summary>
 		Protected Overrides Sub GenerarDatos()
@@ -27,7 +30,7 @@ Partial Public Class SalesReports3
 			' or Fecha_Sistema.
 			Dim modoLectura As PrintMode = CType(CInt(ParametroSQL("LeerDocumentosPorFecha")), PrintMode)
 			Dim campoFecha As String
-			If modoLectura = PrintMode.Documento Then campoFecha = "Fecha" Else campoFecha = "Fecha_Sistema"
+			If modoLectura = PrintMode.Normal Then campoFecha = "Fecha" Else campoFecha = "Fecha_Sistema"
 
 			Dim filtro As String = ""
 			' The filter is built only when OpcionListar is the quoted 'T'. A Turno of 'T' means
@@ -39,7 +42,7 @@ Partial Public Class SalesReports3
 					filtro = "Tipo = 6 AND Terminal = " & ParametroSQL("TerminalInicial") & " AND " & campoFecha & " >= " & ParametroSQL("FechaInicial") & " AND " & campoFecha & " <= " & ParametroSQL("FechaFinal") & " AND Turno = " & ParametroSQL("Turno")
 				End If
 			End If
-			Ta.FillMasivo(azdt, "*", "Documentos_Cabecera", filtro, "Fecha,Numero", False, True, "")
+			Ta.FillMasivo(TablaDocumentos, "*", "Documentos_Cabecera", filtro, "Fecha,Numero", False, True, "")
 
 			' -1 means no dates. With no rows the per-day loop below runs zero times and fechas
 			' stays Nothing.
@@ -63,8 +66,8 @@ Partial Public Class SalesReports3
 			Dim serieAnterior As String
 			Dim cortarTrasDocumento As Boolean
 
-			If modoLectura = PrintMode.Documento Then
-				For Each fila In azdt
+			If modoLectura = PrintMode.Normal Then
+				For Each fila In TablaDocumentos
 					If fila.Fecha <> fechaAnterior Then
 						fechaAnterior = fila.Fecha
 						numFechas += 1
@@ -77,7 +80,7 @@ Partial Public Class SalesReports3
 					End If
 				Next
 			Else
-				For Each fila In azdt
+				For Each fila In TablaDocumentos
 					If fila.Fecha_Sistema <> fechaAnterior Then
 						fechaAnterior = fila.Fecha_Sistema
 						numFechas += 1
@@ -110,7 +113,7 @@ Partial Public Class SalesReports3
 				serieAnterior = ""
 				' Rows of the day come ordered by Serie, so each series forms one contiguous run
 				' and a change of Serie closes the previous one.
-				For Each fila In azdt.Select(campoFecha & " = " & zSQL.FechaMem(fechas(nFecha)), "Serie")
+				For Each fila In TablaDocumentos.Select(campoFecha & " = " & zSQL.FechaMem(fechas(nFecha)), "Serie")
 					' The current receipt is added before the break checks. A break resets
 					' acumulado to this receipt's total, so it counts toward the group it starts.
 					acumulado += fila.Total_Documento
@@ -125,7 +128,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -153,7 +156,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -182,7 +185,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -308,7 +311,7 @@ Partial Public Class SalesReports3
 						For g As Integer = 0 To 99
 							If usados(g) = True Then
 								contador += 1
-								azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+								TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 								indice = 0
 							End If
 						Next
@@ -334,7 +337,7 @@ Partial Public Class SalesReports3
 				For g As Integer = 0 To 99
 					If usados(g) = True Then
 						contador += 1
-						azdv.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
+						TablaGeneral.axgx(contador, fechas(nFecha), bases(g), porcentajes(g), cuotas(g), terminal, 0, 0, 0, 0, 0, 0, indice, 0, 0, 0, 0, rango, primerNumero, ultimoNumero, serieAnterior, "", "", "", "", "", "")
 						indice = 0
 					End If
 				Next
@@ -357,7 +360,7 @@ Partial Public Class SalesReports3
 			Dim terminalResumen As Decimal = 0
 			' The summary covers every fetched row, ignoring days, series and breaks. The terminal
 			' shown is that of the last row.
-			For Each fila In azdt.Rows
+			For Each fila In TablaDocumentos.Rows
 				If fila.Base1 <> 0 Then
 					indice = 0
 					For t1 = 0 To 99
@@ -448,12 +451,12 @@ Partial Public Class SalesReports3
 			For t1 = 0 To 99
 				If usados(t1) = True Then
 					' Summary rows carry FechaMinima instead of a real date.
-					azdu.axgc(t1, zSQL.FechaMinima, porcentajes(t1), bases(t1), cuotas(t1), 0, 0, 0, " ", " ", " ", terminalResumen)
+					TablaIva.axgc(t1, zSQL.FechaMinima, porcentajes(t1), bases(t1), cuotas(t1), 0, 0, 0, " ", " ", " ", terminalResumen)
 				End If
 			Next
 
-			EnlazarListado(azdv)
-			EnlazarSublistado("ResumenIva", azdu)
+			EnlazarListado(TablaGeneral)
+			EnlazarSublistado("ResumenIva", TablaIva)
 		End Sub
 
 #End Region
@@ -513,7 +516,7 @@ Partial Public Class SalesReports3
 			impresion.EscribirTexto(Traducs.Traducs.Traduc(5891) & Parametro("Turno").ToString)
 			impresion.EscribirTexto(Traducs.Traducs.Traduc(4270) & CStr(Parametro("TerminalInicial")))
 			impresion.EscribirTexto(CStr(Parametro("DescTermIni")))
-			If aaya Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
+			If MostrarHoraImpresion Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 			' The main device number is looked up and printed only when numbering is requested.
 			If numerar Then
 				nDispositivoPPal = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
@@ -523,12 +526,12 @@ Partial Public Class SalesReports3
 
 			impresion.EscribirTexto(vt.Ralla)
 			impresion.EscribirTexto(Traducs.Traducs.Traduc(3369).ToUpper & "      " & Traducs.Traducs.Traduc(6543))
-			col4 = Traducs.Traducs.Traduc(4068) & "           %       " & aayk & "      " & Traducs.Traducs.Traduc(3777) & " N.D."
+			col4 = Traducs.Traducs.Traduc(4068) & "           %       " & NombreImpuesto & "      " & Traducs.Traducs.Traduc(3777) & " N.D."
 			impresion.EscribirTexto(col4)
 			impresion.EscribirTexto(vt.Ralla)
 
-			For Each linea In azdv
-				' azdv rows are in date order, so the day header prints once per date.
+			For Each linea In TablaGeneral
+				' TablaGeneral rows are in date order, so the day header prints once per date.
 				If linea.Fecha <> fechaAnterior Then
 					col1 = zFormatStr.sFecha(linea.Fecha, zFormatStr.TipoFecha.SoloFecha, Nothing, 10, zFormatStr.TipoAlineado.Izquierda)
 					col2 = zFormatStr.sString(linea.Cadena1, 40, zFormatStr.TipoAlineado.Izquierda)
@@ -554,11 +557,11 @@ Partial Public Class SalesReports3
 			col3 = zFormatStr.sDecimal(total, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 			impresion.EscribirTexto(col1 & "       " & col2 & " " & col3)
 			impresion.EscribirTexto(vt.Ralla)
-			impresion.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & aayk, vt.Ancho, zFormatStr.TipoAlineado.Centro))
+			impresion.EscribirTexto(zFormatStr.sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, vt.Ancho, zFormatStr.TipoAlineado.Centro))
 			impresion.EscribirTexto(" ")
-			impresion.EscribirTexto("% " & aayl & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & aayk)
-			' Summary lines come from azdu: rate, base and VAT per rate for the whole period.
-			For Each lin2 As CapaDatosProcesos.DsInformes.IvaRow In azdu
+			impresion.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) & "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
+			' Summary lines come from TablaIva: rate, base and VAT per rate for the whole period.
+			For Each lin2 As CapaDatosProcesos.DsInformes.IvaRow In TablaIva
 				col1 = zFormatStr.sDecimal(lin2.Numerico1, zFormatStr.TipoDecimales.Basico, 2, True, False, 5, zFormatStr.TipoAlineado.Izquierda)
 				col2 = zFormatStr.sDecimal(lin2.Numerico2, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)
 				col3 = zFormatStr.sDecimal(lin2.Numerico3, zFormatStr.TipoDecimales.Basico, 2, True, False, 10, zFormatStr.TipoAlineado.Derecha)

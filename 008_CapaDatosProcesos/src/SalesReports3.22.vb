@@ -4,6 +4,8 @@ Partial Public Class SalesReports3
 
     Public Class TableInvitationListing
         Inherits ParameterListing
+        Private tablaMesasInvita As New DsInformes.DtMesasInvitaDataTable
+        Private tablaGeneral As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub GenerarDatos()
             Dim oDtGeneral As DsInformes.DtMesasInvitaRow
@@ -190,7 +192,7 @@ Partial Public Class SalesReports3
             End If
 
 
-            If imprimirHora Then
+            If MostrarHoraImpresion Then
                 Imp.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
             End If
 

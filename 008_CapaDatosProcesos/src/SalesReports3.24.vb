@@ -12,6 +12,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class CommissionDataReport
         Inherits ParameterListing
+        Private GeneralRows As New DsInformes.GeneralDataTable
 
         ''' <summary>
         ''' The header comes first, then one line per row. Totals are kept per Numerico1 only and
@@ -102,7 +103,7 @@ Partial Public Class SalesReports3
                 Report.EscribirTexto(Filtrado)
 
             End If
-            If bImprimirFecha Then
+            If MostrarHoraImpresion Then
                 ' Only the time of printing is shown, not the date.
                 Report.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
             End If

@@ -77,7 +77,7 @@ Partial Public Class SalesReports3
             End If
 
             ' The print time is written only when actually printing.
-            If sEsImprimir Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             If blnNumerar Then
                 Operaciones = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))
@@ -147,6 +147,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class HourlySalesReport
         Inherits ParameterListing
+        Private DeparPlus_dt As New DsInformes.DeparPlusDataTable
 
         ''' <summary>
         ''' Builds a WHERE clause from the terminal range, list or group, the dates and the shift.
@@ -332,7 +333,7 @@ Partial Public Class SalesReports3
                 ListadoImpresion.EscribirTexto(strMensaje)
             End If
 
-            If sEsImprimir Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then ListadoImpresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 
             If blnNumerar Then
                 Operaciones = TerminalMaintenanceValidator.ObtenerNumeroListado(CDec(Parametro("TerminalInicial")))

@@ -9,7 +9,7 @@ Partial Public Class SalesReports3
 
 
     ''' <summary>
-    ''' Prints one cash summary block per distinct terminal found in azfg, then a single closing
+    ''' Prints one cash summary block per distinct terminal found in DtListado, then a single closing
     ''' line after all terminals.
     ''' </summary>
     Public Class CashSummaryReport
@@ -84,7 +84,7 @@ Partial Public Class SalesReports3
             ' Sorting by Numerico3 keeps equal terminals adjacent, so comparing with the previous
             ' value adds each terminal once. With no rows Conta1 stays -1 and the terminal loop
             ' below never runs.
-            For Each Dr In azfg.Select("", "Numerico3")
+            For Each Dr In DtListado.Select("", "Numerico3")
                 If CBool(TerminalAnt = Dr.Numerico3) = False Then
                     TerminalAnt = Dr.Numerico3
                     Conta1 += 1
@@ -111,7 +111,7 @@ Partial Public Class SalesReports3
 
                 impresion.EscribirTexto(Traduc(5891) & Parametro("Turno").ToString)
 
-                If aaya = True Then impresion.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
+                If MostrarHoraImpresion = True Then impresion.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
                 'Si marca la opcion de numerar deberemos de hallar aquí cual es el numero de inicio del primer tiket
                 If HayQueNumerar Then
@@ -119,7 +119,7 @@ Partial Public Class SalesReports3
                     impresion.EscribirTexto(Traduc(5897) & Numeroini)
                 End If
                 If HayQueNumerarDos Then
-                    Numeroini = ShiftCalculator.agut(ShiftCalculator.NumberingKind.oo, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
+                    Numeroini = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, CDec(Parametro("TerminalInicial")), ParametroDate("FechaInicial"), CDec(Parametro("Turno")))
                     impresion.EscribirTexto(Traduc(5897) & Numeroini)
                 End If
 
@@ -130,7 +130,7 @@ Partial Public Class SalesReports3
                 impresion.EscribirTexto(vars.Ralla)
 
                 'Por cada combinacion de letras
-                For Each Dr In azfg.Select("", "NumericoInt1,Numerico3,Cadena4")
+                For Each Dr In DtListado.Select("", "NumericoInt1,Numerico3,Cadena4")
                     If CBool(Dr.Numerico3 = ArrayTerminales(IT1)) = True Then
 
                         'Esto es para poner el total cuando cambiamos de serie
@@ -139,16 +139,16 @@ Partial Public Class SalesReports3
                             If NIT > 0 And NIT <> Dr.NumericoInt1 Then
                                 impresion.EscribirTexto(vars.Ralla)
 
-                                sTxt = sString(Traduc(6118) & aayk, 40, TipoAlineado.Centro)
+                                sTxt = sString(Traduc(6118) & NombreImpuesto, 40, TipoAlineado.Centro)
                                 impresion.EscribirTexto(sTxt)
                                 impresion.EscribirTexto(" ")
 
-                                sTxt2 = sString("    % " & aayl & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & aayk, 40, TipoAlineado.Centro)
+                                sTxt2 = sString("    % " & AbreviaturaImpuesto & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & NombreImpuesto, 40, TipoAlineado.Centro)
                                 impresion.EscribirTexto(sTxt2)
 
                                 ' The filter uses NIT, the finished series, not the series of the
                                 ' current row.
-                                For Each DrDesg As DsInformes.IvaRow In azfd.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
+                                For Each DrDesg As DsInformes.IvaRow In DtIvas.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
 
                                     sTxt = sDecimal(DrDesg.Numerico1, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
                                     sTxt2 = sDecimal(DrDesg.Numerico2, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
@@ -215,13 +215,13 @@ Partial Public Class SalesReports3
 
                     impresion.EscribirTexto(vars.Ralla)
 
-                    sTxt = sString(Traduc(6118) & aayk, 40, TipoAlineado.Centro)
+                    sTxt = sString(Traduc(6118) & NombreImpuesto, 40, TipoAlineado.Centro)
                     impresion.EscribirTexto(sTxt)
                     impresion.EscribirTexto(" ")
-                    sTxt2 = sString("    % " & aayl & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & aayk, 40, TipoAlineado.Centro)
+                    sTxt2 = sString("    % " & AbreviaturaImpuesto & "         " & Traduc(4068) & "     " & Traduc(6122) & " " & NombreImpuesto, 40, TipoAlineado.Centro)
                     impresion.EscribirTexto(sTxt2)
 
-                    For Each DrDesg As DsInformes.IvaRow In azfd.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
+                    For Each DrDesg As DsInformes.IvaRow In DtIvas.Select("Terminal = " & ArrayTerminales(IT1) & " AND NumericoInt1 = " & NIT)
 
                         sTxt = sDecimal(DrDesg.Numerico1, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
                         sTxt2 = sDecimal(DrDesg.Numerico2, TipoDecimales.Basico, 2, True, False, 12, TipoAlineado.Derecha)
@@ -241,7 +241,7 @@ Partial Public Class SalesReports3
                 impresion.EscribirTexto(Numeroserie)
 
                 impresion.EscribirTexto(vars.Ralla)
-                For Each DrL In azff.Select("Terminal = " & ArrayTerminales(IT1))
+                For Each DrL In DtResumenCaja.Select("Terminal = " & ArrayTerminales(IT1))
 
                     nTotF = nTotF + DrL.Importe_Entrada
                     nTotS = nTotS + DrL.Importe_Salida
@@ -284,7 +284,7 @@ Partial Public Class SalesReports3
                 Dim ListDescr(99) As String
                 Dim ListTotal(99) As Decimal
 
-                For Each DrFp In azfe.Select("Terminal = " & ArrayTerminales(IT1), "Numerico3")
+                For Each DrFp In DtResumenFP.Select("Terminal = " & ArrayTerminales(IT1), "Numerico3")
                     'Cargo en mis matrices
                     ListCan(Convert.ToInt32(DrFp.Numerico3)) = DrFp.Numerico3
                     ListCantid(Convert.ToInt32(DrFp.Numerico3)) += DrFp.Numerico1
@@ -330,10 +330,13 @@ Partial Public Class SalesReports3
     End Class
 
     ''' <summary>
-    ''' Loads home-delivery documents per driver into azfj for the delivery listing.
+    ''' Loads home-delivery documents per driver into DtAlbaranesNuevo for the delivery listing.
     ''' </summary>
     Public Class DeliveryDataLoader
         Inherits ParameterListing
+        Private DtLiquidacionSdo As New DsInformes.DtLiquidacionSdoDataTable
+        Private DtAlbaranesNuevo As New DsInformesDos.DtAlbaranesNuevoDataTable
+
         Protected Overrides Sub GenerarDatos()
             Dim CFinal As String = ""
             Dim EmpleadoInicial As Integer = ParametroInt("EmpleadoInicial")
@@ -387,17 +390,17 @@ Partial Public Class SalesReports3
 
             ' Rows are ordered by driver, then by number, so each driver's documents are
             ' contiguous.
-            Ta.FillMasivo(azfi, campos, tablas, CFinal, "Repartidor,Numero", False, True, "")
+            Ta.FillMasivo(DtLiquidacionSdo, campos, tablas, CFinal, "Repartidor,Numero", False, True, "")
 
             Dim drO As DsInformes.DtLiquidacionSdoRow
-            For Each drO In azfi.Select
+            For Each drO In DtLiquidacionSdo.Select
                 ' The document number is derived from the series and number of the header row.
                 Dim NumDoc As Decimal = DocumentoVenta.gzl(drO.Serie, drO.Numero)
-                ' Each fetched header adds one row to azfj; the last four arguments are always 0,
+                ' Each fetched header adds one row to DtAlbaranesNuevo; the last four arguments are always 0,
                 ' "" and 0.
-                azfj.apew(drO.Total_Con_Propina, drO.Fecha, drO.Numero_Documento, drO.Numero, drO.Repartidor, drO.Nombre, drO.Serie, NumDoc, 0, "", 0)
+                DtAlbaranesNuevo.AddDtAlbaranesNuevoRow(drO.Total_Con_Propina, drO.Fecha, drO.Numero_Documento, drO.Numero, drO.Repartidor, drO.Nombre, drO.Serie, NumDoc, 0, "", 0)
             Next
-            EnlazarListado(azfj)
+            EnlazarListado(DtAlbaranesNuevo)
         End Sub
     End Class
 

@@ -4,10 +4,11 @@ Partial Public Class SalesReports3
 
     ''' <summary>
     ''' Prints complimentary items per employee: company header, period, terminal range, two lines
-    ''' per row of azbs, then totals.
+    ''' per row of TablaGeneral, then totals.
     ''' </summary>
     Public Class InvitationsByEmployee
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub ImprimirListado(ByVal work As CapaUtil.zClsListado.VarTrabajo, ByVal settings As PrintSettings, ByVal printer As CapaUtil.zClsImpresionGeneral)
 
@@ -74,7 +75,7 @@ Partial Public Class SalesReports3
                 printer.EscribirTexto(Traducs.Traducs.Traduc(13614) & CStr(Parametro("TerminalFinal")))
                 printer.EscribirTexto(CStr(Parametro("DescTermFin")))
             End If
-            If aaya Then
+            If MostrarHoraImpresion Then
                 printer.EscribirTexto(Traducs.Traducs.Traduc(5896) & System.DateTime.Now.ToLongTimeString())
             End If
             If mustNumber Then
@@ -102,7 +103,7 @@ Partial Public Class SalesReports3
             Dim totalAmount As Decimal = Decimal.Zero
             Dim totalInvitation As Decimal = Decimal.Zero
 
-            For Each row In azbs
+            For Each row In TablaGeneral
                 text1 = CapaUtil.zFormatStr.sDecimal(row.Numerico1, CapaUtil.zFormatStr.TipoDecimales.Basico, 0, True, False, 6, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 text2 = CapaUtil.zFormatStr.sString(row.Cadena1, descWidth, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 quantityText = CapaUtil.zFormatStr.sDecimal(row.Numerico2, CapaUtil.zFormatStr.TipoDecimales.Basico, 3, True, False, 7, CapaUtil.zFormatStr.TipoAlineado.Derecha)
@@ -112,7 +113,7 @@ Partial Public Class SalesReports3
                 ' The label and name fill descWidth+8 characters, and eight spaces follow, so
                 ' Numerico5 starts at column descWidth+16. That is where the amount column starts
                 ' on the line above (6+1+descWidth+1+7+1).
-                text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6107) & aayk & " - " & row.Cadena1, descWidth + 8, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+                text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6107) & NombreImpuesto & " - " & row.Cadena1, descWidth + 8, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
                 text2 = CapaUtil.zFormatStr.sDecimal(row.Numerico5, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Derecha)
                 printer.EscribirTexto(text1 & "        " & text2)
 
@@ -134,7 +135,7 @@ Partial Public Class SalesReports3
             text2 = CapaUtil.zFormatStr.sDecimal(totalAmount, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             printer.EscribirTexto(text1 & text2)
 
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6110) & aayk & ": ", 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
+            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(6110) & NombreImpuesto & ": ", 25, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             text2 = CapaUtil.zFormatStr.sDecimal(totalInvitation, CapaUtil.zFormatStr.TipoDecimales.Basico, 2, True, False, 10, CapaUtil.zFormatStr.TipoAlineado.Izquierda)
             printer.EscribirTexto(text1 & text2)
 
@@ -146,7 +147,7 @@ Partial Public Class SalesReports3
             printer.EscribirTexto(text1)
             text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5988), work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             printer.EscribirTexto(text1)
-            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & aayk, work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
+            text1 = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, work.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro)
             printer.EscribirTexto(text1)
 
             printer.EscribirTexto(" ")
@@ -163,6 +164,9 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DetailListingReport
         Inherits ParameterListing
+        Private TablaDocumentos As New DsInformesPuente.DtDocCabe1DataTable
+        Private TablaIva As New DsInformes.IvaDataTable
+        Private TablaFormasPago As New DsInformes.FpDataTable
 
 
         Protected Overrides Sub GenerarDatos()
@@ -207,7 +211,7 @@ Partial Public Class SalesReports3
                 End If
             End If
             ' Sorting by Terminal first is what the grouping loop below depends on.
-            Ta.FillMasivo(azbt, "Serie,Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5,Total_Documento" & ",Fecha,Comensales", "Documentos_Cabecera", filter, "Terminal,Fecha,Numero", False, True, "")
+            Ta.FillMasivo(TablaDocumentos, "Serie,Numero,Numero_Documento,Mesa,Terminal,Num_Impresiones,Propina,Base1,Base2,Base3,Base4,Base5,IVA1,IVA2,IVA3,IVA4,IVA5,Importe_IVA1,Importe_IVA2,Importe_IVA3,Importe_IVA4,Importe_IVA5,Total_Documento" & ",Fecha,Comensales", "Documentos_Cabecera", filter, "Terminal,Fecha,Numero", False, True, "")
             Ta.FillMasivo(paymentForms, "*", "FormasDePago", "", "", False, True, "")
 
             payments = DocumentoVenta.Obtener_Filas_FormasPago_Nuevo(filter)
@@ -224,7 +228,7 @@ Partial Public Class SalesReports3
             Dim index As Integer
             Dim lastTerminal As Decimal = 0
 
-            For Each docRow In azbt.Select()
+            For Each docRow In TablaDocumentos.Select()
                 Dim found As Boolean
                 found = False
                 Dim paymentFilter As String
@@ -241,10 +245,10 @@ Partial Public Class SalesReports3
 
             Next
             ' Leaves the Primera_FormaPago edits committed, with every row in the Unchanged state.
-            azbt.AcceptChanges()
+            TablaDocumentos.AcceptChanges()
 
 
-            For Each docRow In azbt.Rows
+            For Each docRow In TablaDocumentos.Rows
                 ' Documents come sorted by Terminal, Fecha, Numero, so a change of terminal closes
                 ' the previous terminal's group. Its VAT and payment summaries are written and the
                 ' accumulators cleared before the new row is added. Zero means "no previous
@@ -253,7 +257,7 @@ Partial Public Class SalesReports3
 
                     For index = 0 To 99
                         If vatBases(index) <> Decimal.Zero Then
-                            azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, aayk, " ", " ", lastTerminal)
+                            TablaIva.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -283,7 +287,7 @@ Partial Public Class SalesReports3
 
                     For index = 1 To 99
                         If paymentCodes(index) > 0 Then
-                            azbu.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
+                            TablaFormasPago.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
                         End If
                     Next
 
@@ -395,7 +399,7 @@ Partial Public Class SalesReports3
             ' terminal 0 can be summarised.
             For index = 0 To 99
                 If vatBases(index) <> Decimal.Zero Then
-                    azbv.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, aayk, " ", " ", lastTerminal)
+                    TablaIva.axgc(index, zSQL.FechaMinima, vatRates(index), vatBases(index), vatAmounts(index), 0, 0, 0, NombreImpuesto, " ", " ", lastTerminal)
                 End If
             Next
 
@@ -414,15 +418,15 @@ Partial Public Class SalesReports3
 
             For index = 1 To 99
                 If paymentCodes(index) > 0 Then
-                    azbu.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
+                    TablaFormasPago.axfs(index, zSQL.FechaMinima, paymentCodes(index), paymentTotals(index), Decimal.Zero, paymentCounts(index), 0, 0, paymentNames(index), " ", " ", lastTerminal)
                 End If
             Next
 
             Ta.FillMasivo(terminals, "*", "Terminales", "", "", False, True, "")
 
-            EnlazarListado(azbt)
-            EnlazarSublistado("ResumenIva", azbv)
-            EnlazarSublistado("ResumenFp", azbu)
+            EnlazarListado(TablaDocumentos)
+            EnlazarSublistado("ResumenIva", TablaIva)
+            EnlazarSublistado("ResumenFp", TablaFormasPago)
             EnlazarSublistado("sTerminal", terminals)
 
 

@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
             Dim mStrResultado2 As String = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(CDec(Parametro("TerminalFinal")))
             pImpreso.EscribirTexto(mStrResultado2)
 
-            If PrintTime Then
+            If MostrarHoraImpresion Then
                 pImpreso.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString())
             End If
 
@@ -220,6 +220,10 @@ Partial Public Class SalesReports3
 
     Partial Public Class CashDailyReportData
         Inherits ParameterListing
+        Private CashLinesTable As New DsCaja.Caja_LineasDataTable
+        Private CashSubLinesTable As New DsCaja.Caja_SubLineasDataTable
+        Private ListingTable As New DsInformes.GeneralDataTable
+        Private PaymentSummaryTable As New DsInformes.FpDataTable
 
         ''' <summary>
         ''' Fills the listing with cash sub-lines for the chosen terminals, dates and shift, and

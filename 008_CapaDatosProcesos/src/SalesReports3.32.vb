@@ -4,6 +4,7 @@ Partial Public Class SalesReports3
 
     Public Class DepartmentSalesReport
         Inherits ParameterListing
+        Private dtListado As New DsInformes.DeparPlusDataTable
 
 
         ''' <summary>
@@ -466,7 +467,7 @@ Partial Public Class SalesReports3
                 kzPrinter.EscribirTexto(cadFiltro)
             End If
 
-            If KgcHora Then
+            If MostrarHoraImpresion Then
                 kzPrinter.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
             If hayQueNumerar Then
@@ -556,7 +557,7 @@ Partial Public Class SalesReports3
             kzPrinter.EscribirTexto(cad)
             cad = zFormatStr.sString(Traducs.Traducs.Traduc(5988), Var.Ancho, zFormatStr.TipoAlineado.Centro)
             kzPrinter.EscribirTexto(cad)
-            cad = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & KgcTitulo2, Var.Ancho, zFormatStr.TipoAlineado.Centro)
+            cad = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, Var.Ancho, zFormatStr.TipoAlineado.Centro)
             kzPrinter.EscribirTexto(cad)
 
             Numerar = False

@@ -13,6 +13,8 @@ Partial Public Class SalesReports3
   Partial Public Class DocumentLinesDataLoader
 
     Inherits ParameterListing
+    Private TablaGeneral As New DsInformes.GeneralDataTable
+
     Protected Overrides Sub ImprimirListado(ByVal trabajo As zClsListado.VarTrabajo,
                                                  ByVal configuracion As PrintSettings,
                                                  ByVal impresion As zClsImpresionGeneral)
@@ -93,7 +95,7 @@ Partial Public Class SalesReports3
 
       End If
 
-      If MostrarHora Then
+      If MostrarHoraImpresion Then
         impresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
       End If
 

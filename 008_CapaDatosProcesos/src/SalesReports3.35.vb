@@ -5,6 +5,7 @@ Imports CapaDatosProcesos.DsInformesDos
 Partial Public Class SalesReports3
     Public Class MarginReport
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
 
         Protected Overrides Sub ImprimirListado(vt As CapaUtil.zClsListado.VarTrabajo, config As PrintSettings, impresion As CapaUtil.zClsImpresionGeneral)
             Dim linea As String
@@ -87,7 +88,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            If aaya Then
+            If MostrarHoraImpresion Then
                 impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString())
             End If
 
@@ -103,7 +104,7 @@ Partial Public Class SalesReports3
             ' Each of the three numeric columns takes a space plus 8 characters, 27 in all, and
             ' the description column gets the rest. At the minimum width of 56 that leaves 29.
             longdescripcion = vt.Ancho - 27
-            If aayd = 1 Then
+            If CodigoODescripcion = 1 Then
                 lineadescip = Traducs.Traducs.Traduc(3428)
             Else
                 lineadescip = Traducs.Traducs.Traduc(5985)
@@ -126,7 +127,7 @@ Partial Public Class SalesReports3
             linea = ""
             ' Sorting by department keeps each department's rows together. The break check below
             ' only compares a row with the one before it.
-            For Each rowD In azgc.Select("", "Numerico5")
+            For Each rowD In TablaGeneral.Select("", "Numerico5")
                 ' Zero means no department has been printed yet. A department code of 0 leaves it
                 ' at 0, so the header prints again for every such row.
                 If tunid5Tmp = 0 Then
@@ -164,10 +165,10 @@ Partial Public Class SalesReports3
                 End If
 
                 ' 1 prints the item code, 2 the description text.
-                If aayd = 1 Then
+                If CodigoODescripcion = 1 Then
                     linea = zFormatStr.sDecimal(rowD.Numerico3, 0, 0, True, False, longdescripcion, zFormatStr.TipoAlineado.Izquierda)
                 End If
-                If aayd = 2 Then
+                If CodigoODescripcion = 2 Then
                     linea = zFormatStr.sString(rowD.Cadena1, longdescripcion, zFormatStr.TipoAlineado.Izquierda)
                 End If
 
@@ -218,7 +219,7 @@ Partial Public Class SalesReports3
             impresion.EscribirTexto(linea)
             linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5988), vt.Ancho, 2)
             impresion.EscribirTexto(linea)
-            linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & CStr(aayk), vt.Ancho, 2)
+            linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5989) & CStr(NombreImpuesto), vt.Ancho, 2)
             impresion.EscribirTexto(linea)
             impresion.EscribirTexto(" ")
             linea = CapaUtil.zFormatStr.sString(Traducs.Traducs.Traduc(5900), vt.Ancho, 2)
@@ -234,6 +235,7 @@ End Class
 Partial Public Class SalesReports3
     Public Class CommissionsListReport
         Inherits ParameterListing
+        Private TablaComisiones As New DsInformes.ComisionesDataTable
 
         ''' <summary>
         ''' Builds one output row per agent and PLU, with summed sales and units and the rate picked
@@ -341,8 +343,8 @@ Partial Public Class SalesReports3
                     vComisionamostrar(comisionamostrarI) = comisionamostrarD
                     ' An agent with no matching record is shown under a translated placeholder
                     ' name. A null Comision is taken as 0, meaning no commission.
-                    If Not rowA.apit() Then vNombrecomercial(comisionamostrarI) = rowA.Nombre Else vNombrecomercial(comisionamostrarI) = Traducs.Traducs.Traduc(7111)
-                    If Not rowA.apim() Then vPorcentajecomision(comisionamostrarI) = rowA.Comision Else vPorcentajecomision(comisionamostrarI) = 0
+                    If Not rowA.IsNombreNull() Then vNombrecomercial(comisionamostrarI) = rowA.Nombre Else vNombrecomercial(comisionamostrarI) = Traducs.Traducs.Traduc(7111)
+                    If Not rowA.IsComisionNull() Then vPorcentajecomision(comisionamostrarI) = rowA.Comision Else vPorcentajecomision(comisionamostrarI) = 0
                 End If
             Next
 
@@ -370,15 +372,15 @@ Partial Public Class SalesReports3
                         End If
                         vDescripcionarticulo(jDescripcionarticulo) = jPLUhostelero
 
-                        If Not rowC.apis() Then vDescriRecortada(jDescripcionarticulo) = rowC.Descripcion Else vDescriRecortada(jDescripcionarticulo) = ""
+                        If Not rowC.IsDescripcionNull() Then vDescriRecortada(jDescripcionarticulo) = rowC.Descripcion Else vDescriRecortada(jDescripcionarticulo) = ""
                         If vPorcentajecomision(i) = 0 Then vPorcentajecomisionDescri(jDescripcionarticulo) = 0
 
                         ' A null rate from an unmatched item counts as 0.
-                        If Not rowC.apin() Then Porcomisiones(0) = rowC.Por_Comision1 Else Porcomisiones(0) = 0
-                        If Not rowC.apio() Then Porcomisiones(1) = rowC.Por_Comision2 Else Porcomisiones(1) = 0
-                        If Not rowC.apip() Then Porcomisiones(2) = rowC.Por_Comision3 Else Porcomisiones(2) = 0
-                        If Not rowC.apiq() Then Porcomisiones(3) = rowC.Por_Comision4 Else Porcomisiones(3) = 0
-                        If Not rowC.apir() Then Porcomisiones(4) = rowC.Por_Comision5 Else Porcomisiones(4) = 0
+                        If Not rowC.IsPor_Comision1Null() Then Porcomisiones(0) = rowC.Por_Comision1 Else Porcomisiones(0) = 0
+                        If Not rowC.IsPor_Comision2Null() Then Porcomisiones(1) = rowC.Por_Comision2 Else Porcomisiones(1) = 0
+                        If Not rowC.IsPor_Comision3Null() Then Porcomisiones(2) = rowC.Por_Comision3 Else Porcomisiones(2) = 0
+                        If Not rowC.IsPor_Comision4Null() Then Porcomisiones(3) = rowC.Por_Comision4 Else Porcomisiones(3) = 0
+                        If Not rowC.IsPor_Comision5Null() Then Porcomisiones(4) = rowC.Por_Comision5 Else Porcomisiones(4) = 0
 
                         ' Comision is read as a slot number, not a rate: 1 to 5 pick Por_Comision1
                         ' to Por_Comision5, e.g. Comision 3 takes Porcomisiones(2). 0 gives no
@@ -402,7 +404,7 @@ Partial Public Class SalesReports3
                     Next
                     ' NumVeces numbers output rows in sequence across all agents, starting at 1.
                     NumVeces = NumVeces + 1
-                    azgd.axjo(NumVeces, vComisionamostrar(i), vNombrecomercial(i), "", 0, vDescripcionarticulo(j), vDescriRecortada(j), TotalVenta, vPorcentajecomisionDescri(j), TotalUnidades, 0, 0)
+                    TablaComisiones.axjo(NumVeces, vComisionamostrar(i), vNombrecomercial(i), "", 0, vDescripcionarticulo(j), vDescriRecortada(j), TotalVenta, vPorcentajecomisionDescri(j), TotalUnidades, 0, 0)
                     ' The sums reset for each pair, so each output row carries only its own PLU's
                     ' figures.
                     TotalVenta = 0
@@ -417,7 +419,7 @@ Partial Public Class SalesReports3
                 jDescripcionarticulo = -1
             Next
 
-            MyBase.EnlazarListado(azgd)
+            MyBase.EnlazarListado(TablaComisiones)
 
         End Sub
     End Class

@@ -86,7 +86,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            If pHora Then
+            If MostrarHoraImpresion Then
                 iRep.EscribirTexto(Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 
@@ -205,6 +205,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Partial Public Class SalesReportDataLoader
         Inherits ParameterListing
+        Private vistaDeparPlus As New DsInformes.DeparPlusDataTable
 
         Protected Overrides Sub GenerarDatos()
             Dim vistaInfV As New DsDocumentos.VistaInformesVentaDataTable

@@ -13,7 +13,7 @@ Partial Public Class SalesReports3
         Inherits ParameterListing
 
         ''' <summary>
-        ''' Writes the company header, filters and numbering, then one block per row of azgq with
+        ''' Writes the company header, filters and numbering, then one block per row of Dt with
         ''' per-type amounts, and finally overall totals per type and a grand total.
         ''' </summary>
         Protected Overrides Sub ImprimirListado(trabajo As zClsListado.VarTrabajo, config As PrintSettings, impresora As zClsImpresionGeneral)
@@ -81,7 +81,7 @@ Partial Public Class SalesReports3
             End If
 
 
-            If aaya Then impresora.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString())
+            If MostrarHoraImpresion Then impresora.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString())
 
 
             ' The starting ticket number is printed only when numbering is enabled.
@@ -93,7 +93,7 @@ Partial Public Class SalesReports3
             ' If both numbering options are set, two lines with the same label are printed and the
             ' second uses the shift-based number.
             If HayNumDos Then
-                hTkIni = ShiftCalculator.agut(ShiftCalculator.NumberingKind.NumeroByYearTerminal, Parametro("TerminalInicial"), ParametroDate("FechaInicial"), Parametro("Turno"))
+                hTkIni = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.TotalVentas, Parametro("TerminalInicial"), ParametroDate("FechaInicial"), Parametro("Turno"))
                 impresora.EscribirTexto(Traduc(5897) & hTkIni)
             End If
 
@@ -118,7 +118,7 @@ Partial Public Class SalesReports3
             Dim hayDosTipos As Integer = 0
             Dim sTotalDos As Decimal
             ' Rows are taken in Fecha order, so date headings come out chronologically.
-            For Each fila In azgq.Select("", "Fecha")
+            For Each fila In Dt.Select("", "Fecha")
                 If fila.Fecha <> fechaAnt Then
                     datosEscribir = sFecha(fila.Fecha, TipoFecha.SoloFecha)
                     impresora.EscribirTexto("**" & datosEscribir & "**")
@@ -134,8 +134,8 @@ Partial Public Class SalesReports3
 
                 If fila.Numerico2 <> 0 Then
                     datosEscribir = sDecimal(fila.Numerico2, TipoDecimales.Basico, 2)
-                    ' When azgr is set, the label is fixed text and is not translated.
-                    If azgr Then
+                    ' When _FacturasEnListado is set, the label is fixed text and is not translated.
+                    If _FacturasEnListado Then
                         sDato = sString("TICKETS MESAS (Incluye FM)", 22, TipoAlineado.Izquierda)
                     Else
                         sDato = sString(Traduc(6769), 22, TipoAlineado.Izquierda)
@@ -266,6 +266,9 @@ Partial Public Class SalesReports3
     ''' </summary>
     Partial Public Class CashBoxReport
         Inherits ParameterListing
+        Private TablaCajaLin As New DsInformesTres.DtCajaLinDataTable
+        Private TablaFpCaja As New DsInformesTres.FpCajaDataTable
+
         ''' <summary>
         ''' The same terminal, date and shift condition is used for the grouped query, the line
         ''' query and the sub-line query, so all three cover the same movements.
@@ -333,10 +336,10 @@ Partial Public Class SalesReports3
             Agr2 = "Num_Concepto, " & " Entrada_Salida"   'el agrupamiento , s campos distintos q tienen agregacion
             ' Concept 999 is left out of the grouped listing.
             s = sCondicion & " AND Num_Concepto <> " & 999
-            ' Entry and exit amounts are summed per concept and direction into azgt.
-            Ta.fillMasivo(azgt, Agr, tabla, s, "Num_Concepto", False, True, Agr2)
+            ' Entry and exit amounts are summed per concept and direction into TablaCajaLin.
+            Ta.fillMasivo(TablaCajaLin, Agr, tabla, s, "Num_Concepto", False, True, Agr2)
 
-            For Each FilaDSubF In azgt.Select
+            For Each FilaDSubF In TablaCajaLin.Select
 
                 If FilaDSubF.Num_Concepto = 103 Then
                     FilaDSubF.Descripcion = Traduc(14388)
@@ -475,7 +478,7 @@ Partial Public Class SalesReports3
 
                 ImpF = rF.Importe
                 ' Los anulados se descuentan
-                If azgu(rF.Terminal, rF.Fecha, rF.Linea) = 108 Then
+                If ObtenerNumConcepto(rF.Terminal, rF.Fecha, rF.Linea) = 108 Then
                     ImpF = -ImpF
                 End If
 
@@ -493,13 +496,13 @@ Partial Public Class SalesReports3
                 If ArrayFp(f) > 0 Then
                     ' One summary row is added per payment method, keyed by its number and
                     ' carrying the movement count and net amount.
-                    azgs.alvk(CDec(f), zSQL.FechaMinima, ArrayContFp(f), ArrayImpFp(f), 0D, 0, 0, 9, ArrayNomFp(f), " ", " ", 0D)
+                    TablaFpCaja.AddFpCajaRow(CDec(f), zSQL.FechaMinima, ArrayContFp(f), ArrayImpFp(f), 0D, 0, 0, 9, ArrayNomFp(f), " ", " ", 0D)
                 End If
             Next
             ' The grouped concepts feed the main listing and the payment method summary feeds the
             ' "xResumenFP" sublisting.
-            EnlazarListado(azgt)
-            EnlazarSublistado("xResumenFP", azgs)
+            EnlazarListado(TablaCajaLin)
+            EnlazarSublistado("xResumenFP", TablaFpCaja)
 
         End Sub
     End Class

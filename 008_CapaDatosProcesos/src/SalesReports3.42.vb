@@ -10,6 +10,7 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DepartmentSalesReport2
         Inherits ParameterListing
+        Private TablaDeparPlus As New DsInformes.DeparPlusDataTable
 
         '//1.Se introducen los datos en la tabla Temporal de informes. 
         '  Con ello ya tienen que estar filtrados por : Fechas,Subgrupos, etc...
@@ -436,7 +437,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            If Me.MostrarHora Then
+            If Me.MostrarHoraImpresion Then
 
                 Print.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
@@ -552,7 +553,7 @@ Partial Public Class SalesReports3
             Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5988), vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Print.EscribirTexto(Texto)
 
-            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & Me.FechaImpresion, vt.Ancho, zFormatStr.TipoAlineado.Centro)
+            Texto = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & Me.NombreImpuesto, vt.Ancho, zFormatStr.TipoAlineado.Centro)
             Print.EscribirTexto(Texto)
 
             Print.EscribirTexto(" ")

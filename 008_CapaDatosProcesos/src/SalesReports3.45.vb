@@ -9,10 +9,14 @@ Public Class SalesReports3
     ''' </summary>
     Partial Public Class CashLinesReport
         Inherits ParameterListing
+        Private DsInf1 As New DsInformes.GeneralDataTable
+        Private DsIVA As New DsInformes.IvaDataTable
+        Private DsCajaLineas As New CapaDatos.DsCaja.Caja_LineasDataTable
+        Private DsInf3 As New DsInformes.FpDataTable
 
         ''' <summary>
-        ''' Fills azhr with one total row per document type, azho with the VAT rates of each type,
-        ''' azhq with cash lines and azhp with payment-method rows, then binds them. OpcionListar
+        ''' Fills DsInf1 with one total row per document type, DsIVA with the VAT rates of each type,
+        ''' DsCajaLineas with cash lines and DsInf3 with payment-method rows, then binds them. OpcionListar
         ''' picks the terminal filter: 'T' uses the terminal range directly, while 'L' and 'G' build
         ''' a list from that range.
         ''' </summary>
@@ -152,7 +156,7 @@ Public Class SalesReports3
                         ' DescTerminal still belong to the previous type. One row is written per
                         ' type even when the group spans several terminals, and it carries the
                         ' description from the group's last row.
-                        azhr.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
+                        DsInf1.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
                         0, 0, 0, 0, 0, 0, 0, 0, xTipoDoc, 0, 0, 0, 0, "", "", DescTerminal, "", "",
                         "", "", "", "", "")
                         xBase = 0
@@ -162,7 +166,7 @@ Public Class SalesReports3
                         For zNum = 0 To 99
                             If zBase(zNum) <> 0 Then
                                 xRegistroIva = xRegistroIva + 1
-                                azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, aayk, "", "", 0)
+                                DsIVA.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
                             End If
                         Next zNum
                         ' Clearing every slot keeps rates and amounts from carrying into the next
@@ -282,7 +286,7 @@ Public Class SalesReports3
             ' ----- Impresion del Resumen Diario -----
             If xTipoDoc > 0 Then
                 xRegistro = xRegistro + 1
-                azhr.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
+                DsInf1.axgx(xRegistro, zSQL.FechaMinima, xBase, xNumTic,
                 0, 0, 0, 0, 0, 0, 0, 0, xTipoDoc, 0, 0, 0, 0, "", "", DescTerminal, "", "",
                 "", "", "", "", "")
                 xBase = 0
@@ -290,7 +294,7 @@ Public Class SalesReports3
                 For zNum = 0 To 99
                     If zBase(zNum) <> 0 Then
                         xRegistroIva = xRegistroIva + 1
-                        azho.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, aayk, "", "", 0)
+                        DsIVA.axgc(xRegistroIva, zSQL.FechaMinima, zPorcentajeIva(zNum), zBase(zNum), zCuantiaIva(zNum), xTipoDoc, 0, 0, NombreImpuesto, "", "", 0)
                     End If
                 Next zNum
                 For xRegIva = 0 To 99
@@ -362,11 +366,11 @@ Public Class SalesReports3
 
             'Restricción que no recupere las lineas de facturación.
             Dim xWhereCajaLineas As String = ""
-            ' azhq takes every concept except 999 and is bound unchanged as the xResumenCaja
+            ' DsCajaLineas takes every concept except 999 and is bound unchanged as the xResumenCaja
             ' sub-report.
             xWhereCajaLineas = xWhere & " AND Num_Concepto <> " & 999
 
-            Ta.FillMasivo(azhq, "*", "Caja_Lineas", xWhereCajaLineas, "Terminal,FormaPago", False, True, "")
+            Ta.FillMasivo(DsCajaLineas, "*", "Caja_Lineas", xWhereCajaLineas, "Terminal,FormaPago", False, True, "")
 
             'Seleccionamos líneas con concepto <= 101 o 106
             Dim xCaja_Lineas As New DsCaja.Caja_LineasDataTable
@@ -380,7 +384,7 @@ Public Class SalesReports3
             xSelect = "*"
             xFrom = "Caja_Lineas"
             Dim xWhereCajaLineasRes As String = ""
-            ' Only these concepts feed the payment-method summary in azhp.
+            ' Only these concepts feed the payment-method summary in DsInf3.
             xWhereCajaLineasRes = xWhere & " AND (Num_Concepto <= 101 OR Num_Concepto = 106)"
 
             Ta.FillMasivo(xCaja_Lineas, xSelect, xFrom, xWhereCajaLineasRes, "FormaPago", False, True, "")
@@ -390,7 +394,7 @@ Public Class SalesReports3
                 For xRecorreFp = 1 To 99
                     If zImporte(xRecorreFp) > 0 Then
                         xRegistroFp = xRegistroFp + 1
-                        azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                        DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                            zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                     End If
                 Next xRecorreFp
@@ -435,7 +439,7 @@ Public Class SalesReports3
             For xRecorreFp = 1 To 99
                 If zImporte(xRecorreFp) > 0 Then
                     xRegistroFp = xRegistroFp + 1
-                    azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                    DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                       zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                 End If
             Next xRecorreFp
@@ -459,7 +463,7 @@ Public Class SalesReports3
                 For xRecorreFp = 1 To 99
                     If zImporte(xRecorreFp) > 0 Then
                         xRegistroFp = xRegistroFp + 1
-                        azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                        DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                            zImporte(xRecorreFp), 0, 0, 0, zDescr(xRecorreFp), " ", " ", 0)
                     End If
                 Next xRecorreFp
@@ -473,7 +477,7 @@ Public Class SalesReports3
                 zmpte = oCaja_SubLinea.Importe
 
                 'Capturamos la linea que le corresponde...
-                Dim xNumLinea As Decimal = azhs(oCaja_SubLinea.Terminal, oCaja_SubLinea.Fecha, oCaja_SubLinea.Linea)
+                Dim xNumLinea As Decimal = ObtenerNumConcepto(oCaja_SubLinea.Terminal, oCaja_SubLinea.Fecha, oCaja_SubLinea.Linea)
                 ' Sub-lines whose linked line lookup returns 108 are added with their sign
                 ' reversed.
                 If xNumLinea = 108 Then
@@ -489,7 +493,7 @@ Public Class SalesReports3
             For xRecorreFp = 1 To 99
                 If zImporte(xRecorreFp) > 0 Then
                     xRegistroFp = xRegistroFp + 1
-                    azhp.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
+                    DsInf3.axfs(xRegistroFp, zSQL.FechaMinima, zMoviSal(xRecorreFp), zMoviEnt(xRecorreFp),
                       zImporte(xRecorreFp), 0, 0, 9, zDescr(xRecorreFp), " ", " ", 0)
                 End If
             Next xRecorreFp
@@ -499,7 +503,7 @@ Public Class SalesReports3
             ' DescNumeracion unset.
             If CBool(Me.ParametroSQL("HayQueNumerarDos")) Then
                 Dim Numeracion As Decimal
-                Numeracion = NumberingService.agva(ShiftCalculator.NumberingKind.Fichas, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), CDec(ParametroDec("Turno")))
+                Numeracion = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ResumenCaja, ParametroDec("TerminalInicial"), ParametroDate("FechaInicial"), CDec(ParametroDec("Turno")))
                 If Numeracion > 0 Then
                     Me.AsignarParametro("Numeracion", Numeracion, True)
                     Me.AsignarParametro("DescNumeracion", (Traduc(10797)), False)
@@ -508,10 +512,10 @@ Public Class SalesReports3
 
             ' Binding comes last, after every table is filled. The sub-report names must match the
             ' ones in the report definition.
-            Me.EnlazarListado(azhr)
-            Me.EnlazarSublistado("xIvas", azho)
-            Me.EnlazarSublistado("xResumenCaja", azhq)
-            Me.EnlazarSublistado("xResumenFP", azhp)
+            Me.EnlazarListado(DsInf1)
+            Me.EnlazarSublistado("xIvas", DsIVA)
+            Me.EnlazarSublistado("xResumenCaja", DsCajaLineas)
+            Me.EnlazarSublistado("xResumenFP", DsInf3)
         End Sub
 
     End Class

@@ -5,6 +5,7 @@ Partial Public Class SalesReports3
 
 	Partial Public Class TransferHistoryReport
 		Inherits ParameterListing
+		Private dsHistoricoTraspasosMesas As New CapaDatos.DsHistoricoTraspasosMesas
 
 		''' <summary>
 		''' Imprimir el Informe de en un arhivo de texto o Directamente en la Impresora
@@ -72,7 +73,7 @@ Partial Public Class SalesReports3
 				Impresion.EscribirTexto(Parametro("DescTermFin"))
 			End If
 
-			If blnGrupos Then
+			If MostrarHoraImpresion Then
 				Impresion.EscribirTexto(Traduc(5896) & DateTime.Now.ToLongTimeString)
 			End If
 			If HayQueNumerar Then

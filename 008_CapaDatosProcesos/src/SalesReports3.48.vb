@@ -14,6 +14,8 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class DepartmentPlusReport4
         Inherits ParameterListing
+        Private TablaGeneral As New DsInformes.GeneralDataTable
+
         ''' <summary>
         ''' Writes, in order: the header, the grouped rows, the grand totals and the closing lines.
         ''' Every line is written through impresion.
@@ -88,7 +90,7 @@ Partial Public Class SalesReports3
 
             End If
 
-            If Me.aaya Then
+            If Me.MostrarHoraImpresion Then
                 impresion.EscribirTexto(Traduc(5896) & System.DateTime.Now.ToLongTimeString)
             End If
 
@@ -104,7 +106,7 @@ Partial Public Class SalesReports3
             Dim iAnchoCantidad As Integer = vt.Ancho - 18
 
             Dim sTextoProducto As String
-            If Me.aayd = 1 Then
+            If Me.CodigoODescripcion = 1 Then
                 sTextoProducto = Traduc(3428)
             Else
                 sTextoProducto = Traduc(5985)
@@ -128,7 +130,7 @@ Partial Public Class SalesReports3
 
             ' Grouping depends on this sort. Rows arrive grouped by department (Numerico5), with
             ' the largest quantity (Numerico1) first within each department.
-            For Each moRow In azil.Select("", "Numerico5,Numerico1 DESC")
+            For Each moRow In TablaGeneral.Select("", "Numerico5,Numerico1 DESC")
 
                 ' First row: print the heading of its department.
                 If iGrupoProd = 0 Then
@@ -170,8 +172,8 @@ Partial Public Class SalesReports3
 
                 ' Setting 1 prints the numeric code (Numerico3) and setting 2 prints the text
                 ' (Cadena1), both in the first column.
-                If Me.aayd = 1 Then sString1 = sDecimal(moRow.Numerico3, TipoDecimales.Basico, 0, True, False, iAnchoCantidad, TipoAlineado.Izquierda)
-                If Me.aayd = 2 Then sString1 = sString(moRow.Cadena1, iAnchoCantidad, TipoAlineado.Izquierda)
+                If Me.CodigoODescripcion = 1 Then sString1 = sDecimal(moRow.Numerico3, TipoDecimales.Basico, 0, True, False, iAnchoCantidad, TipoAlineado.Izquierda)
+                If Me.CodigoODescripcion = 2 Then sString1 = sString(moRow.Cadena1, iAnchoCantidad, TipoAlineado.Izquierda)
 
                 sString2 = sDecimal(moRow.Numerico1, TipoDecimales.Basico, 3, True, False, 8, TipoAlineado.Derecha)
                 sString3 = sDecimal(moRow.Numerico2, TipoDecimales.Basico, 2, True, False, 8, TipoAlineado.Derecha)
@@ -222,7 +224,7 @@ Partial Public Class SalesReports3
             impresion.EscribirTexto(sString1)
             sString1 = sString(Traduc(5988), vt.Ancho, TipoAlineado.Centro)
             impresion.EscribirTexto(sString1)
-            sString1 = sString(Traduc(5989) & Me.aayk, vt.Ancho, TipoAlineado.Centro)
+            sString1 = sString(Traduc(5989) & Me.NombreImpuesto, vt.Ancho, TipoAlineado.Centro)
             impresion.EscribirTexto(sString1)
 
             impresion.EscribirTexto(" ")

@@ -93,7 +93,7 @@ Partial Public Class SalesReports3
             End If
 
             ' The print time is added only for AdmInformes.
-            If AdmInformes Then
+            If MostrarHoraImpresion Then
                 clsImpresionGeneral.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
             End If
 
@@ -118,7 +118,7 @@ Partial Public Class SalesReports3
             Dim Unidades As Decimal = 0
             Dim Total As Decimal = 0
             ' Rows print in NumericoInt1 order.
-            For Each dr2 As DeparPlusRow In ListingRows.Select("", "NumericoInt1")
+            For Each dr2 As DeparPlusRow In DeparPlus.Select("", "NumericoInt1")
                 StrNum1 = sString(dr2.Cadena1, alcance)
                 StrNum2 = sDecimal(dr2.Numerico1, 3, 3, True, False, 9, TipoAlineado.Derecha)
                 StrNum3 = sDecimal(dr2.Numerico2, 6, 2, True, False, 10, TipoAlineado.Derecha)
@@ -151,7 +151,7 @@ Partial Public Class SalesReports3
             clsImpresionGeneral.EscribirTexto(StrLineaTexto)
             StrLineaTexto = sString(Traducs.Traducs.Traduc(5988), VTrabajo.Ancho, TipoAlineado.Centro)
             clsImpresionGeneral.EscribirTexto(StrLineaTexto)
-            StrLineaTexto = sString(Traducs.Traducs.Traduc(5989) & ParamNumCajero, VTrabajo.Ancho, TipoAlineado.Centro)
+            StrLineaTexto = sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, VTrabajo.Ancho, TipoAlineado.Centro)
             clsImpresionGeneral.EscribirTexto(StrLineaTexto)
             clsImpresionGeneral.EscribirTexto(" ")
             StrLineaTexto = sString(Traducs.Traducs.Traduc(5900), VTrabajo.Ancho, TipoAlineado.Centro)
@@ -162,6 +162,7 @@ Partial Public Class SalesReports3
     Partial Class DepartmentDataSource
 
         Inherits ParameterListing
+        Private ReportRowSource As New DsInformes.DeparPlusDataTable
 
         Protected Overrides Sub GenerarDatos()
             Dim IvaIncluido As Boolean

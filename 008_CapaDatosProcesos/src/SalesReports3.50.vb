@@ -8,6 +8,8 @@ Partial Public Class SalesReports3
 
     Partial Public Class CancellationListing
         Inherits ParameterListing
+        Private TablaAnulaciones As New DsAnulacionesAuxiliares.Anulaciones_AuxiliaresDataTable
+
 
         ''' <summary>
         ''' Prints the void listing as plain text. It has an optional company header, the filter
@@ -67,7 +69,7 @@ Partial Public Class SalesReports3
                 Impress.EscribirTexto(CType(Parametro("DescTermFin"), String))
             End If
 
-            If MostrarHoraListado Then
+            If MostrarHoraImpresion Then
                 Impress.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
             End If
             If HayQueNumerar Then
@@ -230,6 +232,11 @@ Partial Public Class SalesReports3
 
     Partial Public Class SalesListingPrinter2
         Inherits ParameterListing
+        Private _TablaCabeceras As New DsInformesPuente.DtDocCabe1DataTable
+        Private _NewTablaGlobalIva As New DsInformes.IvaDataTable
+        Private _NewTablaGlobalFp As New DsInformes.FpDataTable
+        Private m_Serie As String = ""
+
 
         ''' <summary>
         ''' Builds the document list for one series and date range, plus per-terminal VAT and
@@ -304,7 +311,7 @@ Partial Public Class SalesReports3
 
                     For BoCont As Integer = 0 To 99
                         If VBase(BoCont) <> 0 Then
-                            _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, m_VIdioma, " ", " ", VTerminal)
+                            _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, NombreImpuesto, " ", " ", VTerminal)
                         End If
                     Next
 
@@ -441,7 +448,7 @@ Partial Public Class SalesReports3
             ' runs for Terminal = 0.
             For BoCont As Integer = 0 To 99
                 If VBase(BoCont) <> 0 Then
-                    _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, m_VIdioma, " ", " ", VTerminal)
+                    _NewTablaGlobalIva.InsertarFila(CInt(BoCont), zSQL.FechaMinima, VImponibleIva(BoCont), VBase(BoCont), VBase2(BoCont), 0, 0, 0, NombreImpuesto, " ", " ", VTerminal)
                 End If
             Next
 

@@ -94,7 +94,7 @@ Partial Public Class SalesReports3
             ' Only a change from the previous row starts a new terminal, so dtDocumentos must
             ' arrive grouped by terminal; if a terminal appears in two separate runs, it lands in
             ' term() twice and its block prints twice.
-            For Each fila In dtDocumentos
+            For Each fila In _TablaCabeceras
 
 
                 If fila.Terminal <> Terminal_Ant Then
@@ -130,13 +130,13 @@ Partial Public Class SalesReports3
                 imp.EscribirTexto(Traducs.Traducs.Traduc(6511) & " : " & CDate(Parametro("FechaInicial")))
                 imp.EscribirTexto(Traducs.Traducs.Traduc(5890) & "   : " & CDate(Parametro("FechaFinal")))
                 imp.EscribirTexto(Traducs.Traducs.Traduc(5891) & Parametro("Turno").ToString)
-                imp.EscribirTexto("SERIE : " & sSerie)
+                imp.EscribirTexto("SERIE : " & m_Serie)
 
-                cadSerie = FiscalRegistry.GetAliasSerie(sSerie)
+                cadSerie = FiscalRegistry.GetAliasSerie(m_Serie)
 
                 imp.EscribirTexto(cadSerie)
 
-                If MostrarHora Then
+                If MostrarHoraImpresion Then
 
                     imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
 
@@ -158,11 +158,11 @@ Partial Public Class SalesReports3
 
                 'Titulo 2
                 imp.EscribirTexto(Traducs.Traducs.Traduc(5032) & "                " & Traducs.Traducs.Traduc(4068) &
-                                  "   " & DESCRIVA & "     " & Traducs.Traducs.Traduc(3777) & " R " & Traducs.Traducs.Traduc(4189))
+                                  "   " & NombreImpuesto & "     " & Traducs.Traducs.Traduc(3777) & " R " & Traducs.Traducs.Traduc(4189))
 
                 imp.EscribirTexto(Variables.Ralla)
 
-                For Each fila In dtDocumentos
+                For Each fila In _TablaCabeceras
 
                     If fila.Terminal = term(row) Then
 
@@ -206,13 +206,13 @@ Partial Public Class SalesReports3
                 imp.EscribirTexto(Variables.Ralla)
 
                 'Desglose IVA
-                imp.EscribirTexto(sString(Traducs.Traducs.Traduc(6121) & DESCRIVA, Variables.Ancho, TipoAlineado.Centro))
+                imp.EscribirTexto(sString(Traducs.Traducs.Traduc(6121) & NombreImpuesto, Variables.Ancho, TipoAlineado.Centro))
                 imp.EscribirTexto(" ")
 
-                imp.EscribirTexto("% " & DESCRIVAC & "       " & Traducs.Traducs.Traduc(4068) &
-                                  "      " & Traducs.Traducs.Traduc(6122) & " " & DESCRIVA)
+                imp.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traducs.Traducs.Traduc(4068) &
+                                  "      " & Traducs.Traducs.Traduc(6122) & " " & NombreImpuesto)
 
-                For Each filaIva In dtIva
+                For Each filaIva In _NewTablaGlobalIva
 
                     If filaIva.Terminal = term(row) Then
                         cadena = sDecimal(filaIva.Numerico1, TipoDecimales.Basico, 2, True, False, 5, TipoAlineado.Izquierda)
@@ -239,7 +239,7 @@ Partial Public Class SalesReports3
                 Dim Nume1 As Decimal = 0
                 Dim Numero2 As Decimal = 0
 
-                For Each filaFp In dtFP
+                For Each filaFp In _NewTablaGlobalFp
 
                     If filaFp.Terminal = term(row) Then
                         cadena = sDecimal(filaFp.Numerico1, TipoDecimales.Basico, 0, True, False, 2, TipoAlineado.Izquierda)
@@ -286,6 +286,11 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class CashCountDataLoader
         Inherits ParameterListing
+        Private dtCaja As New DsInformes.General1DataTable
+        Private dtDesgloseCaja As New DsInformes.FpDataTable
+        Private dtArqueo As New DsInformes.IvaDataTable
+        Private dtDescuadre As New DsInformes.DeparPlusDataTable
+
 
         Protected Overrides Sub GenerarDatos()
 
@@ -547,7 +552,7 @@ Partial Public Class SalesReports3
 
                 ' This reads back the FECHA, TERMINAL and TURNO parameters assigned at the start,
                 ' so those assignments must happen first.
-                SerieArq = NumberingService.RetSerieImpresoraLim(ShiftCalculator.NumberingKind.SerieArqueo, ParametroDec("TERMINAL"), ParametroDate("FECHA"), ParametroDec("TURNO"))
+                SerieArq = ShiftCalculator.ObtenerNumeracion(ShiftCalculator.NumberingKind.ArqueoCaja, ParametroDec("TERMINAL"), ParametroDate("FECHA"), ParametroDec("TURNO"))
 
                 ' Numbering parameters are set only for a positive series, so a zero result leaves
                 ' the report without them.

@@ -3,6 +3,7 @@ Imports CapaUtil.zClsListado.VarTrabajo
 Partial Public Class SalesReports3
     Partial Public Class DocumentListingReport
         Inherits ParameterListing
+        Private Dt_DocumentosCabecera As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
 
         ''' <summary>
         ''' Prints the company header, the date range and shift, then every document grouped by
@@ -69,7 +70,7 @@ Partial Public Class SalesReports3
                 Impresora.EscribirTexto(Parametro("DescTermFin"))
             End If
             ' The print time is shown only when HoraImpresion is set.
-            If HoraImpresion Then Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then Impresora.EscribirTexto(Traducs.Traducs.Traduc(5896) & DateTime.Now.ToLongTimeString)
             If NumerarTickets Then
                 ' The listing number is taken for the initial terminal only, even when a range of
                 ' terminals is printed.

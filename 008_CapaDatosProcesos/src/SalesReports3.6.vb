@@ -13,6 +13,7 @@ Partial Public Class SalesReports3
     Public Class DepartmentDataLoader
 
         Inherits ParameterListing
+        Private DeparPlusTable As New DsInformes.DeparPlusDataTable
 
 
         Protected Overrides Sub GenerarDatos()
@@ -331,7 +332,7 @@ Partial Public Class SalesReports3
             End If
 
             ' The title, dates and shift are printed whatever terminal option was chosen.
-            ImpresionGeneral.EscribirTexto(TituloListado())
+            ImpresionGeneral.EscribirTexto(TituloListado)
 
             ImpresionGeneral.EscribirTexto(Traducs.Traducs.Traduc(6511) & " : " & CDate(Parametro("FechaInicial")))
 
@@ -374,7 +375,7 @@ Partial Public Class SalesReports3
                 ImpresionGeneral.EscribirTexto(FiltroParamTexto)
             End If
 
-            If MostrarHora Then
+            If MostrarHoraImpresion Then
                 ImpresionGeneral.EscribirTexto(Traducs.Traducs.Traduc(5896) + Date.Now.ToLongTimeString)
             End If
 
@@ -434,7 +435,7 @@ Partial Public Class SalesReports3
             Desc = zFormatStr.sString(Traducs.Traducs.Traduc(5988), VarT.Ancho, 2)
             ImpresionGeneral.EscribirTexto(Desc)
 
-            Desc = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & TextoPie, VarT.Ancho, 2)
+            Desc = zFormatStr.sString(Traducs.Traducs.Traduc(5989) & NombreImpuesto, VarT.Ancho, 2)
             ImpresionGeneral.EscribirTexto(Desc)
 
 

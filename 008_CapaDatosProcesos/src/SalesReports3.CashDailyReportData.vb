@@ -3,15 +3,15 @@ Imports Traducs.Traducs
 
 Partial Public Class SalesReports3
     ''' <summary>
-    ''' Per-terminal cash listing. For each terminal found in azfu it prints a heading and the sales
-    ''' lines, with date, group and family breaks and a total. It then prints the azfv rows of the
+    ''' Per-terminal cash listing. For each terminal found in ListingTable it prints a heading and the sales
+    ''' lines, with date, group and family breaks and a total. It then prints the PaymentSummaryTable rows of the
     ''' same terminal with their own total.
     ''' </summary>
     Public Class CashDailyReportData
         Inherits ParameterListing
         ''' <summary>
-        ''' An empty azfu prints only the company header and the closing line. A terminal that
-        ''' appears only in azfv is never listed.
+        ''' An empty ListingTable prints only the company header and the closing line. A terminal that
+        ''' appears only in PaymentSummaryTable is never listed.
         ''' </summary>
         Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
             ' Control de rupturas
@@ -68,7 +68,7 @@ Partial Public Class SalesReports3
             Dim iIndexFa As Integer = -1
             Dim TerminalAnterior As Decimal = -1
             Dim a_Terminales As Decimal() = Nothing
-            Lineas = azfu.Select("", "Numerico1")
+            Lineas = ListingTable.Select("", "Numerico1")
             For Each CABs In Lineas
                 ' Example: Numerico1 values 1, 1, 3 give a_Terminales = {1, 3} and iIndexFa = 1.
                 If CABs.Numerico1 <> TerminalAnterior Then
@@ -93,7 +93,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(4270) + CStr(a_Terminales(k)))
                 Cadena = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(a_Terminales(k))
                 oS.EscribirTexto(Cadena)
-                If aaya Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
+                If MostrarHoraImpresion Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
                 If Numerar Then
                     ' The printed terminal number comes from TerminalInicial, so it is the same in
                     ' every block.
@@ -104,7 +104,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(4265) + "          " + Traduc(4041).ToUpper + "                 " + Traduc(3370).ToUpper + " EMP")
                 oS.EscribirTexto(VarTrabajo.Ralla)
                 ' Info.
-                LinFamilia = azfu.Select("", "Numerico1,Fecha,Numerico2,Numerico3")
+                LinFamilia = ListingTable.Select("", "Numerico1,Fecha,Numerico2,Numerico3")
                 For iterar = 0 To LinFamilia.Length - 1
                     CABs = CType(LinFamilia(iterar), CapaDatosProcesos.DsInformes.GeneralRow)
                     If CABs.Numerico1 = a_Terminales(k) Then
@@ -161,9 +161,9 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(3794) + "                 " + Traduc(3370))
                 ' Bucle de lineas.
                 ImporteTotal = 0
-                ' azfv is read in its own order and filtered by terminal. Its total is kept apart
+                ' PaymentSummaryTable is read in its own order and filtered by terminal. Its total is kept apart
                 ' from the sales total printed above.
-                For Each CAB2s In azfv
+                For Each CAB2s In PaymentSummaryTable
                     If CAB2s.Terminal = a_Terminales(k) Then
                         ' Escribir linea
                         Cadena1 = zFormatStr.sDecimal(CAB2s.Numerico1, zFormatStr.TipoDecimales.Basico, 0, True, False, 2,

@@ -3,12 +3,13 @@ Imports Traducs.Traducs
 
 Partial Public Class SalesReports3
     ''' <summary>
-    ''' Credit-note listing per terminal. Each document in azfw prints its number, base, VAT, total
+    ''' Credit-note listing per terminal. Each document in TablaDocumentos prints its number, base, VAT, total
     ''' and print count, with its reason below when one is set. Base, VAT and total sums close each
     ''' terminal block.
     ''' </summary>
     Public Class DocumentSummaryReport2
         Inherits ParameterListing
+        Private TablaDocumentos As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
 
         Protected Overrides Sub ImprimirListado(ByVal VarTrabajo As CapaUtil.zClsListado.VarTrabajo, ByVal Herramientas As PrintSettings, ByVal oS As CapaUtil.zClsImpresionGeneral)
             Dim Cadena As String
@@ -56,9 +57,9 @@ Partial Public Class SalesReports3
             Dim iIndexFa As Integer = -1
             Dim TerminalAnterior As Decimal = -1
             Dim a_Terminales As Decimal() = Nothing
-            ' Terminals are taken in azfw order without sorting, so rows must arrive grouped by
+            ' Terminals are taken in TablaDocumentos order without sorting, so rows must arrive grouped by
             ' Terminal. A terminal whose rows are split is added twice and its block prints twice.
-            For Each CAB In azfw
+            For Each CAB In TablaDocumentos
                 If CAB.Terminal <> TerminalAnterior Then
                     TerminalAnterior = CAB.Terminal
                     iIndexFa += 1
@@ -84,7 +85,7 @@ Partial Public Class SalesReports3
                 oS.EscribirTexto(Traduc(4270) & CStr(a_Terminales(k)))
                 Cadena = TerminalMaintenanceValidator.ObtenerDescripcionTerminal(a_Terminales(k))
                 oS.EscribirTexto(Cadena)
-                If aaya Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
+                If MostrarHoraImpresion Then oS.EscribirTexto(Traduc(5896) + DateTime.Now.ToLongTimeString)
                 If Numerar Then
                     ' The printed terminal number comes from TerminalInicial, so it is the same in
                     ' every block.
@@ -92,11 +93,11 @@ Partial Public Class SalesReports3
                     oS.EscribirTexto(Traduc(5897) + CStr(TerminalImpresion))
                 End If
                 oS.EscribirTexto(VarTrabajo.Ralla)
-                oS.EscribirTexto(Traduc(5032) + "                " + Traduc(4068) + "   " + aayk + "     " + Traduc(3777) + " R")
+                oS.EscribirTexto(Traduc(5032) + "                " + Traduc(4068) + "   " + NombreImpuesto + "     " + Traduc(3777) + " R")
                 oS.EscribirTexto(VarTrabajo.Ralla)
-                ' All of azfw is read again for each terminal, and only rows of the current one
+                ' All of TablaDocumentos is read again for each terminal, and only rows of the current one
                 ' are printed and summed.
-                For Each CAB In azfw
+                For Each CAB In TablaDocumentos
                     If CAB.Terminal = a_Terminales(k) Then
                         If CAB.Fecha <> FechaUltima Then
                             oS.EscribirTexto(Traduc(6068) & CAB.Fecha)

@@ -6,6 +6,9 @@ Partial Public Class SalesReports3
 
 	Partial Public Class EmployeeClosingListing
 		Inherits ParameterListing
+		Private DtDocCabe As New DsInformesPuente.DtDocCabeDataTable
+		Private DtCamareros As New CapaDatos.DsCamareros.CamarerosDataTable
+		Private DsImpuestosAcumuladosFp As New DsInformes.FpDataTable
 
 		''' <summary>
 		''' This method fills DtDocCabe with the filtered documents and DsImpuestosAcumuladosFp with
@@ -246,7 +249,7 @@ Partial Public Class SalesReports3
 				Imp.EscribirTexto(Traducs.Traducs.Traduc(13614) & Parametro("TerminalFinal"))
 				Imp.EscribirTexto(Parametro("DescTermFin"))
 			End If
-			If ImprimirHora Then Imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
+			If MostrarHoraImpresion Then Imp.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)
 
 			If NumerarCierres = True Then
 				' The closing number is always read for TerminalInicial, even when a range or

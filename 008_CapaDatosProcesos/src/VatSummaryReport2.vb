@@ -8,6 +8,9 @@ Partial Public Class SalesReports3
     ''' </summary>
     Public Class VatSummaryReport2
         Inherits ParameterListing
+        Private DsTrabajo As New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+        Private TablaGeneral As New DsInformes.GeneralDataTable
+        Private TablaIva As New DsInformes.IvaDataTable
 
 
         ''' <summary>
@@ -22,7 +25,7 @@ Partial Public Class SalesReports3
             Dim OpcionLeerRef As PrintMode = CType(ParametroSQL("LeerDocumentosPorFecha"), PrintMode)
             Dim CampoRef As String
             ' The same field drives the filter, the day list and the per-day Select.
-            If OpcionLeerRef = PrintMode.MesPresente Then
+            If OpcionLeerRef = PrintMode.Normal Then
                 CampoRef = "Fecha"
             Else
                 CampoRef = "Fecha_Sistema"
@@ -114,7 +117,7 @@ Partial Public Class SalesReports3
             ' Builds VectorFechas in row order. Only consecutive repeats are merged, and the rows
             ' were loaded ordered by Fecha, Numero. With no rows, ContadorDias stays -1 and the
             ' day loop below never runs.
-            If OpcionLeerRef = PrintMode.MesPresente Then
+            If OpcionLeerRef = PrintMode.Normal Then
                 For Each Fila In DsTrabajo
                     If Fila.Fecha <> UltimoDia Then
                         UltimoDia = Fila.Fecha
@@ -539,7 +542,7 @@ Partial Public Class SalesReports3
                 ImpGral.EscribirTexto(Parametro("DescTermFin"))
             End If
 
-            If ImprimeHora Then ImpGral.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
+            If MostrarHoraImpresion Then ImpGral.EscribirTexto(Traduc(5896) & Date.Now.ToLongTimeString)
 
             If HayQueNumerar Then
                 ' Only TerminalInicial is used, whatever the listing option.
@@ -551,7 +554,7 @@ Partial Public Class SalesReports3
             ImpGral.EscribirTexto(varT.Ralla)
 
             ImpGral.EscribirTexto(Traduc(3369).ToUpper())
-            ImpGral.EscribirTexto(Traduc(4068) & "           %       " & SimboloMoneda & "      " & Traduc(3777))
+            ImpGral.EscribirTexto(Traduc(4068) & "           %       " & NombreImpuesto & "      " & Traduc(3777))
             ImpGral.EscribirTexto(varT.Ralla)
 
             'RECORRO LAS CUENTAS
@@ -599,9 +602,9 @@ Partial Public Class SalesReports3
 
             ImpGral.EscribirTexto(varT.Ralla)
 
-            ImpGral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6121) & SimboloMoneda, varT.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
+            ImpGral.EscribirTexto(CapaUtil.zFormatStr.sString(Traduc(6121) & NombreImpuesto, varT.Ancho, CapaUtil.zFormatStr.TipoAlineado.Centro))
             ImpGral.EscribirTexto(" ")
-            ImpGral.EscribirTexto("% " & TextoIva & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & SimboloMoneda)
+            ImpGral.EscribirTexto("% " & AbreviaturaImpuesto & "       " & Traduc(4068) & "      " & Traduc(6122) & " " & NombreImpuesto)
 
             For Each FilaIva As DsInformes.IvaRow In TablaIva
 
