@@ -154,6 +154,30 @@ Partial Public Class ProfileRecordSet
         Code2 = 2
         Code3 = 3
     End Enum
+
+    Public Sub New(ByVal status As ProfileRecordSet.ProfileStatus)
+        _status = status
+    End Sub
+
+    ''' <summary>
+    ''' A set that holds data has the status Ok.
+    ''' </summary>
+    Public Sub New(ByVal data As TimeRecord)
+        _status = ProfileStatus.Ok
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As ProfileRecordSet.ProfileStatus Implements IResultSet(Of ProfileRecordSet.ProfileStatus, TimeRecord).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of ProfileRecordSet.ProfileStatus, TimeRecord).GetMessage
+        Return _status.ToString()
+    End Function
+
+    Public Function GetData() As TimeRecord Implements IResultSet(Of ProfileRecordSet.ProfileStatus, TimeRecord).GetData
+        Return _data
+    End Function
 End Class
 
 Partial Public Class SupplementsProfileSet
@@ -194,6 +218,27 @@ Partial Public Class SupplementsProfileSet
         Code27 = 27
         Code28 = 28
     End Enum
+
+    Public Sub New(ByVal status As SupplementsProfileSet.SupplementsStatus)
+        _status = status
+    End Sub
+
+    Public Sub New(ByVal data As EccommerceSupplementsProfile)
+        _status = SupplementsStatus.Ok
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As SupplementsProfileSet.SupplementsStatus Implements IResultSet(Of SupplementsProfileSet.SupplementsStatus, EccommerceSupplementsProfile).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of SupplementsProfileSet.SupplementsStatus, EccommerceSupplementsProfile).GetMessage
+        Return _status.ToString()
+    End Function
+
+    Public Function GetData() As EccommerceSupplementsProfile Implements IResultSet(Of SupplementsProfileSet.SupplementsStatus, EccommerceSupplementsProfile).GetData
+        Return _data
+    End Function
 End Class
 
 Partial Public Class ArticleListSet
@@ -237,14 +282,112 @@ Partial Public Class ArticleListSet
 
     Public Enum ArticleKind As Integer
         None = 0
-        Kind1 = 1
-        Kind2 = 2
-        Kind3 = 3
-        Kind4 = 4
-        Kind5 = 5
+        StockError = 1
+        TyCError = 2
+        TyCStockError = 3
+        SalesError = 4
+        SacError = 5
         Kind6 = 6
         Kind7 = 7
     End Enum
+
+    ''' <summary>
+    ''' A refusal of the profile search keeps its number (1 to 13) and its name as the message.
+    ''' </summary>
+    Public Sub New(ByVal status As ArticlesProfileSet.ArticlesStatus)
+        _status = CType(CInt(status), ArticleStatus)
+        _message = status.ToString()
+        _errorCode = CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Sub
+
+    ''' <summary>
+    ''' A failed article search is Failed, with the step's name as the message.
+    ''' </summary>
+    Public Sub New(ByVal status As FilteredCommand.FilteredCommandStep)
+        _status = If(status = FilteredCommand.FilteredCommandStep.Ok, ArticleStatus.Ok, ArticleStatus.Failed)
+        _message = status.ToString()
+        _errorCode = CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Sub
+
+    ''' <summary>
+    ''' The list's own refusals follow the profile search's: kind 1 is status 14, kind 7 is 20.
+    ''' </summary>
+    Public Sub New(ByVal kind As ArticleListSet.ArticleKind)
+        _status = If(kind = ArticleKind.None, ArticleStatus.Ok, CType(ArticleStatus.Code13 + CInt(kind), ArticleStatus))
+        _message = kind.ToString()
+        _errorCode = CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Sub
+
+    ''' <summary>
+    ''' One page of the catalogue and the total the search counted (it may exceed the page).
+    ''' </summary>
+    Public Sub New(ByVal articles As List(Of EccommerceArticleListDataType), ByVal total As Integer)
+        _status = ArticleStatus.Ok
+        _message = ""
+        _data = New ArticleListData(articles, total)
+    End Sub
+
+    Public Function GetStatus() As ArticleListSet.ArticleStatus Implements IResultSet(Of ArticleListSet.ArticleStatus, ArticleListData).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of ArticleListSet.ArticleStatus, ArticleListData).GetMessage
+        Return _message
+    End Function
+
+    Public Function GetData() As ArticleListData Implements IResultSet(Of ArticleListSet.ArticleStatus, ArticleListData).GetData
+        Return _data
+    End Function
+
+    Public Sub FillDocuments(ByVal output As xwsOutputGetFullArticlesList) Implements IRequestHandler(Of xwsOutputGetFullArticlesList).FillDocuments
+        If _data IsNot Nothing Then output.NumberItems = _data.Count
+        output.ErrorMessage = _message
+    End Sub
+
+    Public Function GetErrorCode() As ErrorMessages.ErrorCode Implements IRequestHandler(Of xwsOutputGetFullArticlesList).GetErrorCode
+        Return _errorCode
+    End Function
+
+    Public Function GetErrorText() As String Implements IRequestHandler(Of xwsOutputGetFullArticlesList).GetErrorText
+        Return _message
+    End Function
+End Class
+
+''' <summary>
+''' Result of the filtered article search (ArticleSynchronizer): the page of articles and the
+''' total the search counted, or the step that failed.
+''' </summary>
+Public Class FilteredCommand
+    Implements IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult)
+
+    Private ReadOnly _status As FilteredCommandStep
+    Private ReadOnly _data As ArticleListResult
+
+    Public Enum FilteredCommandStep As Integer
+        Failed = -1
+        Ok = 0
+    End Enum
+
+    Public Sub New(ByVal status As FilteredCommandStep)
+        _status = status
+    End Sub
+
+    Public Sub New(ByVal articles As IEnumerable(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalArticleListDataType), ByVal total As Integer)
+        _status = FilteredCommandStep.Ok
+        _data = New ArticleListResult(articles, total)
+    End Sub
+
+    Public Function GetStatus() As FilteredCommandStep Implements IResultSet(Of FilteredCommandStep, ArticleListResult).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of FilteredCommandStep, ArticleListResult).GetMessage
+        Return _status.ToString()
+    End Function
+
+    Public Function GetData() As ArticleListResult Implements IResultSet(Of FilteredCommandStep, ArticleListResult).GetData
+        Return _data
+    End Function
 End Class
 
 Public Class TimeRecord
@@ -280,6 +423,43 @@ Partial Public Class LoginSet
         Code2 = 2
         Code3 = 3
     End Enum
+
+    Public Sub New(ByVal status As LoginSet.LoginStatus, Optional ByVal message As String = "")
+        _status = status
+        _message = message
+    End Sub
+
+    Public Sub New(ByVal data As AuthSessionResponse)
+        _status = LoginStatus.Ok
+        _message = ""
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As LoginSet.LoginStatus Implements IResultSet(Of LoginSet.LoginStatus, AuthSessionResponse).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of LoginSet.LoginStatus, AuthSessionResponse).GetMessage
+        Return _message
+    End Function
+
+    Public Function GetData() As AuthSessionResponse Implements IResultSet(Of LoginSet.LoginStatus, AuthSessionResponse).GetData
+        Return _data
+    End Function
+
+    Public Sub FillDocuments(ByVal output As wsOutputLogin) Implements IRequestHandler(Of wsOutputLogin).FillDocuments
+        If _data IsNot Nothing Then output.AuthSession = _data.AuthSession
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Function GetErrorCode() As ErrorMessages.ErrorCode Implements IRequestHandler(Of wsOutputLogin).GetErrorCode
+        Return CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Function
+
+    Public Function GetErrorText() As String Implements IRequestHandler(Of wsOutputLogin).GetErrorText
+        If _status = LoginStatus.Ok Then Return ""
+        Return If(String.IsNullOrEmpty(_message), _status.ToString(), _message)
+    End Function
 End Class
 
 Partial Public Class ProfileStatusSet
@@ -297,6 +477,29 @@ Partial Public Class ProfileStatusSet
         Ok = 0
         Failed = 1
     End Enum
+
+    Public Sub New(ByVal status As ProfileStatusSet.StatusKind, Optional ByVal message As String = "")
+        _status = status
+        _message = message
+    End Sub
+
+    Public Sub New(ByVal data As StatusRecord)
+        _status = StatusKind.Ok
+        _message = ""
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As ProfileStatusSet.StatusKind Implements IResultSet(Of ProfileStatusSet.StatusKind, StatusRecord).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of ProfileStatusSet.StatusKind, StatusRecord).GetMessage
+        Return If(String.IsNullOrEmpty(_message), _status.ToString(), _message)
+    End Function
+
+    Public Function GetData() As StatusRecord Implements IResultSet(Of ProfileStatusSet.StatusKind, StatusRecord).GetData
+        Return _data
+    End Function
 End Class
 
 Public Class StatusRecord
@@ -315,6 +518,29 @@ Partial Public Class ExportSet
         Ok = 0
         Failed = 1
     End Enum
+
+    Public Sub New(ByVal status As ExportSet.ExportKind, Optional ByVal message As String = "")
+        _status = status
+        _message = message
+    End Sub
+
+    Public Sub New(ByVal data As AllergenList)
+        _status = ExportKind.Ok
+        _message = ""
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As ExportSet.ExportKind Implements IResultSet(Of ExportSet.ExportKind, AllergenList).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of ExportSet.ExportKind, AllergenList).GetMessage
+        Return If(String.IsNullOrEmpty(_message), _status.ToString(), _message)
+    End Function
+
+    Public Function GetData() As AllergenList Implements IResultSet(Of ExportSet.ExportKind, AllergenList).GetData
+        Return _data
+    End Function
 End Class
 
 Partial Public Class DocumentExportSet
@@ -352,6 +578,88 @@ Partial Public Class DocumentExportSet
         Code5 = 5
         Code6 = 6
     End Enum
+
+    Public Sub New(ByVal status As DocumentExportSet.DocumentExportKind, Optional ByVal message As String = "")
+        _status = status
+        _message = message
+    End Sub
+
+    ''' <summary>
+    ''' The lists of documents of each type an export profile gives.
+    ''' </summary>
+    Public Sub New(ByVal documentsByType As IDictionary(Of TipoDocumentoWebLink, IEnumerable(Of ExpandoObject)))
+        _status = DocumentExportKind.Ok
+        _message = ""
+        _documentsByType = documentsByType
+    End Sub
+
+    ''' <summary>
+    ''' The stock and sales summary rows, by key.
+    ''' </summary>
+    Public Sub New(ByVal documentsByKey As IDictionary(Of Decimal, IEnumerable(Of ExpandoObject)))
+        _status = DocumentExportKind.Ok
+        _message = ""
+        _documentsByKey = documentsByKey
+    End Sub
+
+    ''' <summary>
+    ''' One management document of each type.
+    ''' </summary>
+    Public Sub New(ByVal documentByType As IDictionary(Of TipoDocumentoWebLink, ExpandoObject))
+        _status = DocumentExportKind.Ok
+        _message = ""
+        _documentByType = documentByType
+    End Sub
+
+    ''' <summary>
+    ''' A single exported document (the purchase notes).
+    ''' </summary>
+    Public Sub New(ByVal document As ExpandoObject)
+        _status = DocumentExportKind.Ok
+        _message = ""
+        _document = document
+    End Sub
+
+    Public Function GetStatus() As DocumentExportSet.DocumentExportKind Implements IResultSet(Of DocumentExportSet.DocumentExportKind, IDictionary(Of TipoDocumentoWebLink, IEnumerable(Of ExpandoObject))).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of DocumentExportSet.DocumentExportKind, IDictionary(Of TipoDocumentoWebLink, IEnumerable(Of ExpandoObject))).GetMessage
+        Return If(String.IsNullOrEmpty(_message), _status.ToString(), _message)
+    End Function
+
+    Public Function GetData() As IDictionary(Of TipoDocumentoWebLink, IEnumerable(Of ExpandoObject)) Implements IResultSet(Of DocumentExportSet.DocumentExportKind, IDictionary(Of TipoDocumentoWebLink, IEnumerable(Of ExpandoObject))).GetData
+        Return _documentsByType
+    End Function
+
+    Public Sub FillDocuments(ByVal output As wsOutputExportDocumentsByExportProfile) Implements IRequestHandler(Of wsOutputExportDocumentsByExportProfile).FillDocuments
+        output.DocumentsLists = _documentsByType
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Sub FillDocuments(ByVal output As wsOutputExportStockAndSalesSummaryByExportProfile) Implements IRequestHandler(Of wsOutputExportStockAndSalesSummaryByExportProfile).FillDocuments
+        output.ExportedData = _documentsByKey
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Sub FillDocuments(ByVal output As wsOutputExportManagmentDocumentsByExportProfile) Implements IRequestHandler(Of wsOutputExportManagmentDocumentsByExportProfile).FillDocuments
+        output.DocumentsLists = _documentByType
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Sub FillDocuments(ByVal output As wsOutputExportPurchaseNotes) Implements IRequestHandler(Of wsOutputExportPurchaseNotes).FillDocuments
+        output.ExportedData = _document
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Function GetErrorCode() As ErrorMessages.ErrorCode Implements IRequestHandler(Of wsOutputExportDocumentsByExportProfile).GetErrorCode, IRequestHandler(Of wsOutputExportStockAndSalesSummaryByExportProfile).GetErrorCode, IRequestHandler(Of wsOutputExportManagmentDocumentsByExportProfile).GetErrorCode, IRequestHandler(Of wsOutputExportPurchaseNotes).GetErrorCode
+        Return CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Function
+
+    Public Function GetErrorText() As String Implements IRequestHandler(Of wsOutputExportDocumentsByExportProfile).GetErrorText, IRequestHandler(Of wsOutputExportStockAndSalesSummaryByExportProfile).GetErrorText, IRequestHandler(Of wsOutputExportManagmentDocumentsByExportProfile).GetErrorText, IRequestHandler(Of wsOutputExportPurchaseNotes).GetErrorText
+        If _status = DocumentExportKind.Ok Then Return ""
+        Return GetMessage()
+    End Function
 End Class
 
 ''' <summary>
@@ -577,20 +885,63 @@ Partial Public Class ArticlesProfileSet
 
     Public Enum ArticlesStatus As Integer
         Ok = 0
-        Code1 = 1
-        Code2 = 2
-        Code3 = 3
-        Code4 = 4
-        Code5 = 5
-        Code6 = 6
-        Code7 = 7
-        Code8 = 8
-        Code9 = 9
-        Code10 = 10
-        Code11 = 11
-        Code12 = 12
+        Perfil_invalido = 1
+        Articulo_Inicial_Invalido = 2
+        Articulo_Final_Invalido = 3
+        Departamento_Inicial_Invalido = 4
+        Departamento_Final_Invalido = 5
+        Rango_Invalido = 6
+        Filtro_Invalido = 7
+        Perfil_Sin_Acceso = 8
+        Perfil_Sin_Pedidos = 9
+        Error_Filtro = 10
+        Error_en_base_de_datos = 11
+        Error_Tipos_Iva = 12
         Code13 = 13
     End Enum
+
+    Public Sub New(ByVal status As ArticlesProfileSet.ArticlesStatus, Optional ByVal message As String = "")
+        _status = status
+        _message = message
+    End Sub
+
+    ''' <summary>
+    ''' One page of a profile's articles and the total the filter counted before paging.
+    ''' </summary>
+    Public Sub New(ByVal articles As List(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalProfileArticlesDataType), ByVal total As Integer)
+        _status = ArticlesStatus.Ok
+        _message = ""
+        _data = New ProfileArticlesData(articles, total)
+    End Sub
+
+    Public Function GetStatus() As ArticlesProfileSet.ArticlesStatus Implements IResultSet(Of ArticlesProfileSet.ArticlesStatus, ProfileArticlesData).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of ArticlesProfileSet.ArticlesStatus, ProfileArticlesData).GetMessage
+        Return If(String.IsNullOrEmpty(_message), _status.ToString(), _message)
+    End Function
+
+    Public Function GetData() As ProfileArticlesData Implements IResultSet(Of ArticlesProfileSet.ArticlesStatus, ProfileArticlesData).GetData
+        Return _data
+    End Function
+
+    Public Sub FillDocuments(ByVal output As wsOutputGetArticlesOfProfile) Implements IRequestHandler(Of wsOutputGetArticlesOfProfile).FillDocuments
+        If _data IsNot Nothing Then
+            output.ArticlesListData = _data.Articles.Cast(Of ExportProfileArticlesDataType)().ToList()
+            output.NumberItems = _data.Count
+        End If
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Function GetErrorCode() As ErrorMessages.ErrorCode Implements IRequestHandler(Of wsOutputGetArticlesOfProfile).GetErrorCode
+        Return CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Function
+
+    Public Function GetErrorText() As String Implements IRequestHandler(Of wsOutputGetArticlesOfProfile).GetErrorText
+        If _status = ArticlesStatus.Ok Then Return ""
+        Return GetMessage()
+    End Function
 End Class
 
 Partial Public Class DepartmentSet
@@ -607,6 +958,48 @@ Partial Public Class DepartmentSet
         Code1 = 1
         Code2 = 2
     End Enum
+
+    Public Sub New(ByVal status As DepartmentSet.DepartmentStatus, Optional ByVal message As String = "")
+        _status = status
+        _message = message
+    End Sub
+
+    Public Sub New(ByVal data As DepartmentProfileList)
+        _status = DepartmentStatus.Ok
+        _message = ""
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As DepartmentSet.DepartmentStatus Implements IResultSet(Of DepartmentSet.DepartmentStatus, DepartmentProfileList).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of DepartmentSet.DepartmentStatus, DepartmentProfileList).GetMessage
+        Return If(String.IsNullOrEmpty(_message), _status.ToString(), _message)
+    End Function
+
+    Public Function GetData() As DepartmentProfileList Implements IResultSet(Of DepartmentSet.DepartmentStatus, DepartmentProfileList).GetData
+        Return _data
+    End Function
+
+    Public Sub FillDocuments(ByVal output As wsOutputGetDepartmentListOfProfile) Implements IRequestHandler(Of wsOutputGetDepartmentListOfProfile).FillDocuments
+        If _data IsNot Nothing Then output.Departamentos = _data.Departments
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Sub FillDocuments(ByVal output As LantaZa.WebLink_ComandosEncriptados_InOut.wsOutputGetDepartmentsPlanningPeluquerias) Implements IRequestHandler(Of LantaZa.WebLink_ComandosEncriptados_InOut.wsOutputGetDepartmentsPlanningPeluquerias).FillDocuments
+        If _data IsNot Nothing Then output.Departments = _data.Departments
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Function GetErrorCode() As ErrorMessages.ErrorCode Implements IRequestHandler(Of wsOutputGetDepartmentListOfProfile).GetErrorCode, IRequestHandler(Of LantaZa.WebLink_ComandosEncriptados_InOut.wsOutputGetDepartmentsPlanningPeluquerias).GetErrorCode
+        Return CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Function
+
+    Public Function GetErrorText() As String Implements IRequestHandler(Of wsOutputGetDepartmentListOfProfile).GetErrorText, IRequestHandler(Of LantaZa.WebLink_ComandosEncriptados_InOut.wsOutputGetDepartmentsPlanningPeluquerias).GetErrorText
+        If _status = DepartmentStatus.Ok Then Return ""
+        Return GetMessage()
+    End Function
 End Class
 
 Partial Public Class SupplementsSet
@@ -621,6 +1014,41 @@ Partial Public Class SupplementsSet
         Code1 = 1
         Code2 = 2
     End Enum
+
+    Public Sub New(ByVal status As SupplementsSet.SupplementStatus)
+        _status = status
+    End Sub
+
+    Public Sub New(ByVal data As SupplementList)
+        _status = SupplementStatus.Ok
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As SupplementsSet.SupplementStatus Implements IResultSet(Of SupplementsSet.SupplementStatus, SupplementList).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of SupplementsSet.SupplementStatus, SupplementList).GetMessage
+        Return _status.ToString()
+    End Function
+
+    Public Function GetData() As SupplementList Implements IResultSet(Of SupplementsSet.SupplementStatus, SupplementList).GetData
+        Return _data
+    End Function
+
+    Public Sub FillDocuments(ByVal output As wsOutputGetSupplementsProfiles) Implements IRequestHandler(Of wsOutputGetSupplementsProfiles).FillDocuments
+        If _data IsNot Nothing Then output.SupplementsProfiles = _data.Supplements.ToList()
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Function GetErrorCode() As ErrorMessages.ErrorCode Implements IRequestHandler(Of wsOutputGetSupplementsProfiles).GetErrorCode
+        Return CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Function
+
+    Public Function GetErrorText() As String Implements IRequestHandler(Of wsOutputGetSupplementsProfiles).GetErrorText
+        If _status = SupplementStatus.Ok Then Return ""
+        Return GetMessage()
+    End Function
 End Class
 
 Partial Public Class PlanningSet
@@ -635,6 +1063,27 @@ Partial Public Class PlanningSet
         Code2 = 2
         Code3 = 3
     End Enum
+
+    Public Sub New(ByVal status As PlanningSet.PlanningStatus)
+        _status = status
+    End Sub
+
+    Public Sub New(ByVal data As PlanningData)
+        _status = PlanningStatus.Ok
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As PlanningSet.PlanningStatus Implements IResultSet(Of PlanningSet.PlanningStatus, PlanningData).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of PlanningSet.PlanningStatus, PlanningData).GetMessage
+        Return _status.ToString()
+    End Function
+
+    Public Function GetData() As PlanningData Implements IResultSet(Of PlanningSet.PlanningStatus, PlanningData).GetData
+        Return _data
+    End Function
 End Class
 
 Partial Public Class ExportNoteSet
@@ -654,6 +1103,27 @@ Partial Public Class ExportNoteSet
         Code6 = 6
         Code7 = 7
     End Enum
+
+    Public Sub New(ByVal status As ExportNoteSet.ExportNoteStatus)
+        _status = status
+    End Sub
+
+    Public Sub New(ByVal data As ExportNoteData)
+        _status = ExportNoteStatus.Ok
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As ExportNoteSet.ExportNoteStatus Implements IResultSet(Of ExportNoteSet.ExportNoteStatus, ExportNoteData).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of ExportNoteSet.ExportNoteStatus, ExportNoteData).GetMessage
+        Return _status.ToString()
+    End Function
+
+    Public Function GetData() As ExportNoteData Implements IResultSet(Of ExportNoteSet.ExportNoteStatus, ExportNoteData).GetData
+        Return _data
+    End Function
 End Class
 
 Partial Public Class ItemSacSet
@@ -665,12 +1135,60 @@ Partial Public Class ItemSacSet
 
     Public Enum ItemSacStatus As Integer
         Ok = 0
-        Code1 = 1
-        Code2 = 2
+        Disabled = 1
+        NotFound = 2
         Code3 = 3
         Code4 = 4
         Code5 = 5
     End Enum
+
+    Public Sub New(ByVal status As ItemSacSet.ItemSacStatus)
+        _status = status
+    End Sub
+
+    Public Sub New(ByVal data As ItemSacData)
+        _status = ItemSacStatus.Ok
+        _data = data
+    End Sub
+
+    Public Function GetStatus() As ItemSacSet.ItemSacStatus Implements IResultSet(Of ItemSacSet.ItemSacStatus, ItemSacData).GetStatus
+        Return _status
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of ItemSacSet.ItemSacStatus, ItemSacData).GetMessage
+        Return _status.ToString()
+    End Function
+
+    Public Function GetData() As ItemSacData Implements IResultSet(Of ItemSacSet.ItemSacStatus, ItemSacData).GetData
+        Return _data
+    End Function
+
+    ''' <summary>
+    ''' The article's description and up to three dimensions, each with the texts of its values.
+    ''' </summary>
+    Public Sub FillDocuments(ByVal output As wsOutputGetItemSAC) Implements IRequestHandler(Of wsOutputGetItemSAC).FillDocuments
+        If _data IsNot Nothing Then
+            output.Description = _data.Text
+            Dim destinos As SACType() = {output.InfoD1, output.InfoD2, output.InfoD3}
+            For i As Integer = 0 To Math.Min(_data.Dimensions.Count, destinos.Length) - 1
+                Dim dimension As SAC_DimensionInfo = _data.Dimensions(i)
+                destinos(i).Active = dimension.Active
+                destinos(i).DValue = dimension.Index
+                destinos(i).DName = dimension.Name
+                destinos(i).DText = dimension.Values.Select(Function(v) v.Description).ToList()
+            Next
+        End If
+        output.ErrorMessage = GetErrorText()
+    End Sub
+
+    Public Function GetErrorCode() As ErrorMessages.ErrorCode Implements IRequestHandler(Of wsOutputGetItemSAC).GetErrorCode
+        Return CType(CInt(_status), ErrorMessages.ErrorCode)
+    End Function
+
+    Public Function GetErrorText() As String Implements IRequestHandler(Of wsOutputGetItemSAC).GetErrorText
+        If _status = ItemSacStatus.Ok Then Return ""
+        Return GetMessage()
+    End Function
 End Class
 
 Public Class ProfileArticlesData
@@ -680,6 +1198,23 @@ Public Class ProfileArticlesData
     ''' </summary>
     Private _articles As IEnumerable(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalProfileArticlesDataType)
     Private _count As Integer
+
+    Public Sub New(ByVal articles As IEnumerable(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalProfileArticlesDataType), ByVal count As Integer)
+        _articles = articles
+        _count = count
+    End Sub
+
+    Public ReadOnly Property Articles As IEnumerable(Of LantaZa.WebLink_ComandosEncriptados_InOut.InternalProfileArticlesDataType)
+        Get
+            Return _articles
+        End Get
+    End Property
+
+    Public ReadOnly Property Count As Integer
+        Get
+            Return _count
+        End Get
+    End Property
 End Class
 
 Public Class PlanningData
@@ -697,12 +1232,56 @@ End Class
 Public Class FlagData
     Private _value As Integer
     Private _flag As Boolean
+
+    ''' <summary>
+    ''' A step's count of rows and whether it failed.
+    ''' </summary>
+    Public Sub New(ByVal numRegistros As Integer, ByVal conError As Boolean)
+        _value = numRegistros
+        _flag = conError
+    End Sub
+
+    Public ReadOnly Property NumRegistros As Integer
+        Get
+            Return _value
+        End Get
+    End Property
+
+    Public ReadOnly Property ConError As Boolean
+        Get
+            Return _flag
+        End Get
+    End Property
 End Class
 
 Public Class ItemSacData
     Private _itemId As Long
     Private _dimensions As IList(Of SAC_DimensionInfo)
     Private _text As String
+
+    Public Sub New(ByVal itemId As Long, ByVal dimensions As IList(Of SAC_DimensionInfo), ByVal text As String)
+        _itemId = itemId
+        _dimensions = dimensions
+        _text = text
+    End Sub
+
+    Public ReadOnly Property ItemId As Long
+        Get
+            Return _itemId
+        End Get
+    End Property
+
+    Public ReadOnly Property Dimensions As IList(Of SAC_DimensionInfo)
+        Get
+            Return _dimensions
+        End Get
+    End Property
+
+    Public ReadOnly Property Text As String
+        Get
+            Return _text
+        End Get
+    End Property
 End Class
 
 Public Class ArticleListData
@@ -711,4 +1290,21 @@ Public Class ArticleListData
     ''' </summary>
     Private _articles As IEnumerable(Of EccommerceArticleListDataType)
     Private _count As Integer
+
+    Public Sub New(ByVal articles As IEnumerable(Of EccommerceArticleListDataType), ByVal count As Integer)
+        _articles = articles
+        _count = count
+    End Sub
+
+    Public ReadOnly Property Articles As IEnumerable(Of EccommerceArticleListDataType)
+        Get
+            Return _articles
+        End Get
+    End Property
+
+    Public ReadOnly Property Count As Integer
+        Get
+            Return _count
+        End Get
+    End Property
 End Class
