@@ -204,7 +204,7 @@ Partial Public Class DataExporter
     ''' a translated message on the first failure. Sections always run in the order written below,
     ''' whatever order the list has. Each section runs at most once because only Contains is tested,
     ''' so duplicate options change nothing. ListaDeOpciones must not be Nothing. A failure returns
-    ''' at once without undoing anything, so sections added earlier stay in PaqueteDatos.
+    ''' at once without undoing anything, so sections added earlier stay in DsSincronizar.
     ''' </summary>
     Public Function ExportSelectedTables(ListaDeOpciones As List(Of enumSeleccionOpcionesEnvio), ListaRutasFotografias As DataTable, ByVal Comentario As String,
                                                 ListasPreciosASincr As Decimal(), ListaPreciosProgramadosASinc As Decimal()) As String
@@ -268,12 +268,12 @@ Partial Public Class DataExporter
                 Return Traduc(7547)
             End If
 
-            ' The two tables are added to PaqueteDatos before PreciosProgramadosEnDataTables runs.
+            ' The two tables are added to DsSincronizar before PreciosProgramadosEnDataTables runs.
             ' If that call fails, the tables are already in the package when the error is
             ' returned. ListaPreciosProgramadosASinc is used only here.
             If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.PreciosProgramados) Then
-                PaqueteDatos.Tables.Add(dtPreciosProgramadosCabecera)
-                PaqueteDatos.Tables.Add(dtPreciosProgramadosLineas)
+                DsSincronizar.Tables.Add(dtPreciosProgramadosCabecera)
+                DsSincronizar.Tables.Add(dtPreciosProgramadosLineas)
 
                 If Not PreciosProgramadosEnDataTables(ListaPreciosProgramadosASinc) Then
                     Return Traduc(14084)
@@ -477,17 +477,123 @@ Partial Public Class DataExporter
                     End Try
                 Next
                 ' This is set whenever a photo table was passed in, even one with zero rows.
-                CabeceraPaquete.OtrosDatos = True
+                Parametros.OtrosDatos = True
             End If
             ' Nothing leaves any existing package comment untouched. An empty string replaces it.
             If Comentario IsNot Nothing Then
-                CabeceraPaquete.Comentario = Comentario
+                Parametros.Comentario = Comentario
             End If
 
         End If
 
         ' Empty text is the only success signal a caller gets.
         Return ""
+    End Function
+
+
+    ''' <summary>
+    ''' The customers and their employees, branches, contacts, agreed prices and home-delivery data.
+    ''' </summary>
+    Private Function ClientesEnDataTables() As Boolean
+        Return CrearInfoPaquete(New List(Of DataTable) From {dtClientes, dtClienteEmpleados, dtClientesDelegaciones, dtClientesPersonasContacto, dtClientesPreciosPactadosArticulos, dtClientesSDO}, dtClientes.TableName)
+    End Function
+
+    ''' <summary>
+    ''' The full article export: every article with all its line tables, sizes and colours, and the
+    ''' deleted articles and codes when those options are chosen.
+    ''' </summary>
+    Private Function ArticulosEnDataTables(ListaDeOpciones As List(Of enumSeleccionOpcionesEnvio)) As Boolean
+        Dim tablas As New List(Of DataTable) From {dtArticulos, dtArticulosEscandallos, dtArticulosStock, dtArticulosAlternativos, dtArticulosCoeficientes,
+                                                   dtArticulosPreciosPactados, dtArticulosTarifasFactur, dtArticulosTyCDefinicion, dtArticulosTyC, dtArticulosTyCStock, dtArticulosAlergias}
+        Return CrearInfoPaquete(tablas, dtArticulos.TableName) AndAlso ArticulosBorradosEnDataTables(ListaDeOpciones)
+    End Function
+
+    ''' <summary>
+    ''' The reduced article export: the articles and only the line tables chosen (Art_* options).
+    ''' </summary>
+    Private Function ArticulosEnDataTables_Reducido(ListaDeOpciones As List(Of enumSeleccionOpcionesEnvio)) As Boolean
+        Dim tablas As New List(Of DataTable) From {dtArticulos}
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.Art_Alternativos) Then tablas.Add(dtArticulosAlternativos)
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.Art_Coeficientes) Then tablas.Add(dtArticulosCoeficientes)
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.Art_Escandallos) Then tablas.Add(dtArticulosEscandallos)
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.Art_PreciosPactados) Then tablas.Add(dtArticulosPreciosPactados)
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.Art_Stock) Then tablas.Add(dtArticulosStock)
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.Art_Tarifas) Then tablas.Add(dtArticulosTarifasFactur)
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.Art_Alergenos) Then tablas.Add(dtArticulosAlergias)
+        Return CrearInfoPaquete(tablas, dtArticulos.TableName) AndAlso ArticulosBorradosEnDataTables(ListaDeOpciones)
+    End Function
+
+    Private Function ArticulosBorradosEnDataTables(ListaDeOpciones As List(Of enumSeleccionOpcionesEnvio)) As Boolean
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.ArticulosBorrados) AndAlso Not CrearInfoPaquete(dtArticulosBorrados, dtArticulosBorrados.TableName) Then Return False
+        If ListaDeOpciones.Contains(enumSeleccionOpcionesEnvio.ArticulosAlterBorrados) AndAlso Not CrearInfoPaquete(dtArticulosAlterBorrados, dtArticulosAlterBorrados.TableName) Then Return False
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The article profiles: headers and departments, and (unless reduced) the profiles' articles with
+    ''' their prices. A list of profile codes limits the export to those profiles; a profile per
+    ''' terminal export takes the profiles the terminals use.
+    ''' </summary>
+    Private Function PerfilesEnDataTables(ListasPreciosASincr As Decimal(), Reducido As Boolean, PorTerminal As Boolean) As Boolean
+        Dim perfiles As New List(Of Decimal)
+        If ListasPreciosASincr IsNot Nothing Then perfiles.AddRange(ListasPreciosASincr)
+        If PorTerminal Then
+            Dim dtTerminales As New CapaDatos.DsTerminales.TerminalesDataTable
+            ObtenerSincro().Fill(dtTerminales, "*", dtTerminales.TableName)
+            For Each terminal As CapaDatos.DsTerminales.TerminalesRow In dtTerminales
+                If Not terminal.IsNull(dtTerminales.Perfil_PlusColumn) AndAlso Not perfiles.Contains(terminal.Perfil_Plus) Then perfiles.Add(terminal.Perfil_Plus)
+            Next
+        End If
+        Dim tablas As New List(Of Tuple(Of DataTable, String)) From {
+            Tuple.Create(Of DataTable, String)(dtPerfilesTerminal, "Codigo"),
+            Tuple.Create(Of DataTable, String)(dtDepartamentosPerfiles, "Perfil"),
+            Tuple.Create(Of DataTable, String)(dtDepartamentosAsociadosPerfiles, "Perfil")}
+        If Not Reducido Then tablas.Add(Tuple.Create(Of DataTable, String)(dtArticulosPerfil, "Perfil"))
+        Mensajes.AnyadirMensaje(dtPerfilesTerminal.TableName)
+        For Each tabla In tablas
+            If Not LlenarPorCodigos(tabla.Item1, tabla.Item2, perfiles) Then Return False
+        Next
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The scheduled prices' rows (their tables are already in the package), limited to the codes given.
+    ''' </summary>
+    Private Function PreciosProgramadosEnDataTables(ListaPreciosProgramadosASinc As Decimal()) As Boolean
+        Dim codigos As New List(Of Decimal)
+        If ListaPreciosProgramadosASinc IsNot Nothing Then codigos.AddRange(ListaPreciosProgramadosASinc)
+        Mensajes.AnyadirMensaje(dtPreciosProgramadosCabecera.TableName)
+        Return LlenarPorCodigos(dtPreciosProgramadosCabecera, "Codigo", codigos) AndAlso LlenarPorCodigos(dtPreciosProgramadosLineas, "Codigo", codigos)
+    End Function
+
+    ''' <summary>
+    ''' The terminals' key layouts and their programmed keys.
+    ''' </summary>
+    Private Function BotoneraEnDataTables() As Boolean
+        Return CrearInfoPaquete(New List(Of DataTable) From {dtBotoneraCabecera, dtBotonera, dtBotoneraTeclasCabecera, dtBotoneraTeclasLineas}, dtBotonera.TableName)
+    End Function
+
+    ''' <summary>
+    ''' Reads the rows whose column is one of the codes (all rows with no codes) and adds the table to
+    ''' the package.
+    ''' </summary>
+    Private Function LlenarPorCodigos(tabla As DataTable, columna As String, codigos As List(Of Decimal)) As Boolean
+        Dim ta As CapaUtil.zTableAdapter = ObtenerSincro()
+        If codigos.Count = 0 Then
+            ta.Fill(tabla, "*", tabla.TableName)
+        Else
+            Dim parametros As New List(Of SqlClient.SqlParameter)
+            For i As Integer = 0 To codigos.Count - 1
+                parametros.Add(New SqlClient.SqlParameter("@C" & i, codigos(i)))
+            Next
+            ta.FillConParametros(tabla, "*", tabla.TableName, String.Format("{0} IN ({1})", columna, String.Join(",", parametros.Select(Function(p) p.ParameterName))), parametros)
+        End If
+        If ta.ErrorDescripcion.Length > 0 Then
+            Mensajes.AnyadirMensaje(ta.ErrorDescripcion)
+            Return False
+        End If
+        If Not DsSincronizar.Tables.Contains(tabla.TableName) Then DsSincronizar.Tables.Add(tabla)
+        Return True
     End Function
 
 #End Region

@@ -77,6 +77,16 @@ Partial Public Class DsPaqueteComunicaciones
 
     Partial Public Class ParametrosPaqueteDataTable
         Inherits Global.System.Data.TypedTableBase(Of ParametrosPaqueteRow)
+        Private columnFechaini As Global.System.Data.DataColumn
+        Private columnFechafin As Global.System.Data.DataColumn
+        Private columnTermini As Global.System.Data.DataColumn
+        Private columnTermfin As Global.System.Data.DataColumn
+        Private columnVentas As Global.System.Data.DataColumn
+        Private columnFacturacion As Global.System.Data.DataColumn
+        Private columnFusion As Global.System.Data.DataColumn
+        Private columnOtrosDatos As Global.System.Data.DataColumn
+        Private columnComentario As Global.System.Data.DataColumn
+        Private columnPaqueteConGestion As Global.System.Data.DataColumn
         Private columnOffline As Global.System.Data.DataColumn
 
         Public Sub New()
@@ -106,6 +116,66 @@ Partial Public Class DsPaqueteComunicaciones
         Public ReadOnly Property OfflineColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnOffline
+            End Get
+        End Property
+
+        Public ReadOnly Property FechainiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFechaini
+            End Get
+        End Property
+
+        Public ReadOnly Property FechafinColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFechafin
+            End Get
+        End Property
+
+        Public ReadOnly Property TerminiColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTermini
+            End Get
+        End Property
+
+        Public ReadOnly Property TermfinColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTermfin
+            End Get
+        End Property
+
+        Public ReadOnly Property VentasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnVentas
+            End Get
+        End Property
+
+        Public ReadOnly Property FacturacionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFacturacion
+            End Get
+        End Property
+
+        Public ReadOnly Property FusionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFusion
+            End Get
+        End Property
+
+        Public ReadOnly Property OtrosDatosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnOtrosDatos
+            End Get
+        End Property
+
+        Public ReadOnly Property ComentarioColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnComentario
+            End Get
+        End Property
+
+        Public ReadOnly Property PaqueteConGestionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPaqueteConGestion
             End Get
         End Property
 
@@ -154,11 +224,41 @@ Partial Public Class DsPaqueteComunicaciones
 
         Friend Sub InitVars()
             Me.columnOffline = MyBase.Columns("Offline")
+            Me.columnFechaini = MyBase.Columns("Fechaini")
+            Me.columnFechafin = MyBase.Columns("Fechafin")
+            Me.columnTermini = MyBase.Columns("Termini")
+            Me.columnTermfin = MyBase.Columns("Termfin")
+            Me.columnVentas = MyBase.Columns("Ventas")
+            Me.columnFacturacion = MyBase.Columns("Facturacion")
+            Me.columnFusion = MyBase.Columns("Fusion")
+            Me.columnOtrosDatos = MyBase.Columns("OtrosDatos")
+            Me.columnComentario = MyBase.Columns("Comentario")
+            Me.columnPaqueteConGestion = MyBase.Columns("PaqueteConGestion")
         End Sub
 
         Private Sub InitClass()
             Me.columnOffline = New Global.System.Data.DataColumn("Offline", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnOffline)
+            Me.columnFechaini = New Global.System.Data.DataColumn("Fechaini", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFechaini)
+            Me.columnFechafin = New Global.System.Data.DataColumn("Fechafin", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFechafin)
+            Me.columnTermini = New Global.System.Data.DataColumn("Termini", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTermini)
+            Me.columnTermfin = New Global.System.Data.DataColumn("Termfin", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTermfin)
+            Me.columnVentas = New Global.System.Data.DataColumn("Ventas", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVentas)
+            Me.columnFacturacion = New Global.System.Data.DataColumn("Facturacion", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFacturacion)
+            Me.columnFusion = New Global.System.Data.DataColumn("Fusion", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFusion)
+            Me.columnOtrosDatos = New Global.System.Data.DataColumn("OtrosDatos", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOtrosDatos)
+            Me.columnComentario = New Global.System.Data.DataColumn("Comentario", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnComentario)
+            Me.columnPaqueteConGestion = New Global.System.Data.DataColumn("PaqueteConGestion", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPaqueteConGestion)
         End Sub
 
         Public Function NewParametrosPaqueteRow() As ParametrosPaqueteRow
@@ -228,6 +328,216 @@ Partial Public Class DsPaqueteComunicaciones
             Me(Me.tableParametrosPaquete.OfflineColumn) = Global.System.Convert.DBNull
         End Sub
 
+        Public Property Fechaini() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.FechainiColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fechaini' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.FechainiColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechainiNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.FechainiColumn)
+        End Function
+
+        Public Sub SetFechainiNull()
+            Me(Me.tableParametrosPaquete.FechainiColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fechafin() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.FechafinColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fechafin' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.FechafinColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechafinNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.FechafinColumn)
+        End Function
+
+        Public Sub SetFechafinNull()
+            Me(Me.tableParametrosPaquete.FechafinColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Termini() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.TerminiColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Termini' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.TerminiColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTerminiNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.TerminiColumn)
+        End Function
+
+        Public Sub SetTerminiNull()
+            Me(Me.tableParametrosPaquete.TerminiColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Termfin() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.TermfinColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Termfin' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.TermfinColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTermfinNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.TermfinColumn)
+        End Function
+
+        Public Sub SetTermfinNull()
+            Me(Me.tableParametrosPaquete.TermfinColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Ventas() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.VentasColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ventas' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.VentasColumn) = value
+            End Set
+        End Property
+
+        Public Function IsVentasNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.VentasColumn)
+        End Function
+
+        Public Sub SetVentasNull()
+            Me(Me.tableParametrosPaquete.VentasColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Facturacion() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.FacturacionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Facturacion' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.FacturacionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFacturacionNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.FacturacionColumn)
+        End Function
+
+        Public Sub SetFacturacionNull()
+            Me(Me.tableParametrosPaquete.FacturacionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fusion() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.FusionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fusion' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.FusionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFusionNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.FusionColumn)
+        End Function
+
+        Public Sub SetFusionNull()
+            Me(Me.tableParametrosPaquete.FusionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property OtrosDatos() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.OtrosDatosColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'OtrosDatos' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.OtrosDatosColumn) = value
+            End Set
+        End Property
+
+        Public Function IsOtrosDatosNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.OtrosDatosColumn)
+        End Function
+
+        Public Sub SetOtrosDatosNull()
+            Me(Me.tableParametrosPaquete.OtrosDatosColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Comentario() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.ComentarioColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Comentario' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.ComentarioColumn) = value
+            End Set
+        End Property
+
+        Public Function IsComentarioNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.ComentarioColumn)
+        End Function
+
+        Public Sub SetComentarioNull()
+            Me(Me.tableParametrosPaquete.ComentarioColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property PaqueteConGestion() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableParametrosPaquete.PaqueteConGestionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PaqueteConGestion' in table 'ParametrosPaquete' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableParametrosPaquete.PaqueteConGestionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPaqueteConGestionNull() As Boolean
+            Return Me.IsNull(Me.tableParametrosPaquete.PaqueteConGestionColumn)
+        End Function
+
+        Public Sub SetPaqueteConGestionNull()
+            Me(Me.tableParametrosPaquete.PaqueteConGestionColumn) = Global.System.Convert.DBNull
+        End Sub
+
     End Class
 
     Public Class ParametrosPaqueteRowChangeEvent
@@ -256,6 +566,8 @@ Partial Public Class DsPaqueteComunicaciones
 
     Partial Public Class FicherosExternosDataTable
         Inherits Global.System.Data.TypedTableBase(Of FicherosExternosRow)
+        Private columnNombreFichero As Global.System.Data.DataColumn
+        Private columnContenido As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -280,6 +592,18 @@ Partial Public Class DsPaqueteComunicaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property NombreFicheroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombreFichero
+            End Get
+        End Property
+
+        Public ReadOnly Property ContenidoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnContenido
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -317,9 +641,15 @@ Partial Public Class DsPaqueteComunicaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnNombreFichero = MyBase.Columns("NombreFichero")
+            Me.columnContenido = MyBase.Columns("Contenido")
         End Sub
 
         Private Sub InitClass()
+            Me.columnNombreFichero = New Global.System.Data.DataColumn("NombreFichero", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombreFichero)
+            Me.columnContenido = New Global.System.Data.DataColumn("Contenido", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnContenido)
         End Sub
 
         Public Function NewFicherosExternosRow() As FicherosExternosRow
@@ -366,6 +696,48 @@ Partial Public Class DsPaqueteComunicaciones
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
             MyBase.New(rb)
             Me.tableFicherosExternos = CType(Me.Table,FicherosExternosDataTable)
+        End Sub
+
+        Public Property NombreFichero() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableFicherosExternos.NombreFicheroColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NombreFichero' in table 'FicherosExternos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFicherosExternos.NombreFicheroColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNombreFicheroNull() As Boolean
+            Return Me.IsNull(Me.tableFicherosExternos.NombreFicheroColumn)
+        End Function
+
+        Public Sub SetNombreFicheroNull()
+            Me(Me.tableFicherosExternos.NombreFicheroColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Contenido() As Byte()
+            Get
+                Try 
+                    Return CType(Me(Me.tableFicherosExternos.ContenidoColumn),Byte())
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Contenido' in table 'FicherosExternos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFicherosExternos.ContenidoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsContenidoNull() As Boolean
+            Return Me.IsNull(Me.tableFicherosExternos.ContenidoColumn)
+        End Function
+
+        Public Sub SetContenidoNull()
+            Me(Me.tableFicherosExternos.ContenidoColumn) = Global.System.Convert.DBNull
         End Sub
 
     End Class
