@@ -3,4 +3,8 @@
 ''' </summary>
 Public Class HoneiPaymentResult
     Public ReadOnly Property RawResponse As String
+
+    Public Sub New(ByVal raw As String)
+        RawResponse = raw
+    End Sub
 End Class

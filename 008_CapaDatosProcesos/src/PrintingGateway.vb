@@ -263,4 +263,179 @@ Partial Public Class PrintingGateway
 		NotProcessed = 201
 	End Enum
 
+
+	''' <summary>
+	''' Servidor is the payment app's host ("host" or "host:port"); isRemote when the app runs on
+	''' an Android device rather than beside the program. Description names the till on the receipts.
+	''' </summary>
+	Public Sub New(ByVal Servidor As String, ByVal isRemote As Boolean, ByVal Description As String, ByVal customerReceipt As TipoImpresionUnReciboEnVenta, ByVal merchantReceipt As TipoImpresionUnReciboEnVenta, ByVal log As ILog)
+		_isRemote = isRemote
+		_description = Description
+		_customerReceiptPrint = customerReceipt
+		_merchantReceiptPrint = merchantReceipt
+		_log = log
+		_gatewayType = If(isRemote, PaymentGatewayManager.TipoPasarela.GlobalPaymentDesdeAndroid, PaymentGatewayManager.TipoPasarela.GlobalPaymentDesdeTPV)
+		Dim partes() As String = If(Servidor, "").Split(":"c)
+		_localAddress = If(partes(0) = "", "127.0.0.1", partes(0))
+		Dim puerto As Integer = If(isRemote, RemotePort, LocalPort)
+		If partes.Length > 1 Then Integer.TryParse(partes(1), puerto)
+		_client = New GlobalPaymentClient(New UriBuilder(Uri.UriSchemeHttp, _localAddress, puerto).Uri, log)
+	End Sub
+
+	''' <summary>
+	''' Opens the session with the payment app beside the program.
+	''' </summary>
+	Public Sub PasarelaInit()
+		Iniciar()
+	End Sub
+
+	''' <summary>
+	''' Opens the session with the payment app of the Android device.
+	''' </summary>
+	Public Sub PasarelaInitRemota()
+		_isRemote = True
+		Iniciar()
+	End Sub
+
+	Private Sub Iniciar()
+		Try
+			Dim respuesta As GlobalPayment.Model.InitResponse = _client.Init()
+			_lastMessage = If(respuesta Is Nothing, "", respuesta.ResultMessage)
+		Catch ex As Exception
+			_lastMessage = ex.Message
+		End Try
+		_log.AnyadirMensaje("PASARELAS DE PAGO - {0} ({1}): {2}", {_description, _localAddress, _lastMessage})
+	End Sub
+
+	Public Overrides ReadOnly Property GatewayType As PaymentGatewayManager.TipoPasarela
+		Get
+			Return _gatewayType
+		End Get
+	End Property
+
+	Public Overrides WriteOnly Property Printer As IDevicePrinter
+		Set(value As IDevicePrinter)
+			_display = value
+		End Set
+	End Property
+
+	Public Overrides ReadOnly Property CurrentResult As PaymentGatewayManager.PaymentData
+		Get
+			Return _payment
+		End Get
+	End Property
+
+	Public Overrides Function ProcessPayment(amount As Decimal, reference As String) As Boolean
+		Return Ejecutar(PaymentGatewayManager.Operacion.Venta, amount, reference, Function() _client.Pay(reference, amount))
+	End Function
+
+	''' <summary>
+	''' The refund names the sale by the transaction id the app gave it (ProviderReference).
+	''' </summary>
+	Public Overrides Function ProcessRefund(amount As Decimal, originalPayment As PaymentGatewayManager.PaymentData, reference As String) As Boolean
+		Dim transaccion As String = If(originalPayment Is Nothing, "", originalPayment.ProviderReference)
+		Return Ejecutar(PaymentGatewayManager.Operacion.Devolucion, amount, reference, Function() _client.Refund(transaccion, amount))
+	End Function
+
+	''' <summary>
+	''' Runs the call on a worker that switching the reader off can abandon, reads the app's answer
+	''' (ResultCode 0 is an accepted operation) and prints the receipts the row asks for.
+	''' </summary>
+	Private Function Ejecutar(operacion As PaymentGatewayManager.Operacion, importe As Decimal, referencia As String, llamada As Func(Of GlobalPayment.Model.TransactionResult)) As Boolean
+		_cancellation = New CancellationTokenSource
+		_display?.PrintOperation(operacion, importe)
+		Dim datos As New PaymentGatewayManager.PaymentData With {.GatewayType = _gatewayType, .Operation = operacion, .Amount = importe, .Reference = referencia, .OperationDate = DateTime.Now, .OperatorName = _description}
+		_pendingTask = Task.Run(Function() Leer(datos, llamada()), _cancellation.Token)
+		Try
+			_pendingTask.Wait(_cancellation.Token)
+			_payment = _pendingTask.Result
+		Catch ex As AggregateException
+			_log.AnyadirMensaje(String.Format("GLOBAL PAYMENT {0}: {1}", _localAddress, ex.InnerException.Message))
+			datos.ErrorText = ex.InnerException.Message
+			_payment = datos
+		Catch ex As OperationCanceledException
+			datos.ErrorText = ex.Message
+			_payment = datos
+		Catch ex As Exception
+			_log.AnyadirMensaje(String.Format("GLOBAL PAYMENT {0}: {1}", _localAddress, ex.Message))
+			datos.ErrorText = ex.Message
+			_payment = datos
+		End Try
+		_lastMessage = GetStatusMessage()
+		If _payment.Completed Then
+			If _customerReceiptPrint = TipoImpresionUnReciboEnVenta.Imprimir Then Imprimir(_payment, False)
+			If _merchantReceiptPrint = TipoImpresionUnReciboEnVenta.Imprimir Then Imprimir(_payment, True)
+		End If
+		_display?.ReportStatus(_payment.Completed, _lastMessage)
+		Return _payment.Completed
+	End Function
+
+	Private Sub Imprimir(pago As PaymentGatewayManager.PaymentData, paraComercio As Boolean)
+		Try
+			_client.Print(BuildReceipt(pago, paraComercio))
+		Catch ex As Exception
+			_log.AnyadirMensaje(String.Format("GLOBAL PAYMENT {0}: {1}", _localAddress, ex.Message))
+		End Try
+	End Sub
+
+	''' <summary>
+	''' The app's answer in the payment, with the fields BuildReceipt prints.
+	''' </summary>
+	Private Shared Function Leer(datos As PaymentGatewayManager.PaymentData, resultado As GlobalPayment.Model.TransactionResult) As PaymentGatewayManager.PaymentData
+		datos.ResponseCode = resultado.ResultCode.ToString()
+		datos.ResponseText = resultado.ResultMessage
+		datos.Invoice = resultado.OrderId
+		datos.Completed = (resultado.ResultCode = 0)
+		If Not datos.Completed Then datos.ErrorText = resultado.ResultMessage
+		Dim ticket As GlobalPayment.Model.Ticket = resultado.Ticket
+		If ticket IsNot Nothing Then
+			datos.AuthCode = ticket.Authorization
+			datos.Ticket = ticket.Authorization
+			datos.CardNumber = ticket.CardNumber
+			datos.CardLabel = ticket.CardType
+			datos.MerchantId = ticket.MerchantId.ToString()
+			datos.ShopName = ticket.Aid
+			datos.Phone = ticket.TerminalId
+			datos.TerminalId = ticket.TerminalId
+			datos.ProviderReference = ticket.Id.ToString()
+			datos.OperationNumber = ticket.Id.ToString()
+			datos.CustomerName = ticket.Id.ToString()
+			datos.Signature = If(ticket.SignatureImage, "")
+			datos.IsPrinted = (ticket.SignatureIndicator <> 0)
+			datos.VerificationMethod = If(ticket.PinIndicator <> 0, "P", "")
+		End If
+		Return datos
+	End Function
+
+	Public Overrides Function GetStatusMessage() As String
+		If _payment Is Nothing Then Return If(_lastMessage, "")
+		If _payment.Completed Then Return _payment.ResponseText
+		Return If(_payment.ErrorText, "")
+	End Function
+
+	''' <summary>
+	''' True when the payment app opens a session.
+	''' </summary>
+	Public Overrides Function IsConnected() As Boolean
+		Try
+			Dim respuesta As GlobalPayment.Model.InitResponse = _client.Init()
+			Return respuesta IsNot Nothing AndAlso respuesta.ResultCode = 0
+		Catch ex As Exception
+			_lastMessage = ex.Message
+			Return False
+		End Try
+	End Function
+
+	''' <summary>
+	''' Switching the reader off abandons the operation being waited for.
+	''' </summary>
+	Protected Overrides Sub SetCardReaderEnabled(enabled As Boolean)
+		If Not enabled Then _cancellation?.Cancel()
+	End Sub
+
+	Public Overrides Sub Dispose()
+		_cancellation?.Dispose()
+		_client.Dispose()
+		MyBase.Dispose()
+	End Sub
 End Class

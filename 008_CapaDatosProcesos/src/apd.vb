@@ -253,6 +253,88 @@ Partial Public Class PrinterGateway
     Private ReadOnly _printerRow As CapaDatos.DsImpresoras.ImpresorasRow
     Private _disposedValue As Boolean
 
+
+    ''' <summary>
+    ''' The ClearOne gateway of the till: the service's settings (port, client, shop, till, DCC) and
+    ''' the till's printer for the receipts.
+    ''' </summary>
+    Public Sub New(ByVal config As ClearOne.Configuracion.ClsClearOnePOCOConfig, ByVal printerRow As CapaDatos.DsImpresoras.ImpresorasRow, ByVal log As CapaUtil.ILog)
+        _printerRow = printerRow
+        _log = log
+        _client = New ClearOneClient(config, log)
+    End Sub
+
+    ''' <summary>
+    ''' Connects to the ClearOne service.
+    ''' </summary>
+    Public Sub ClearOneInit()
+        _log.AnyadirMensaje("PASARELAS DE PAGO - ClearOne {0}", {If(_client.Conectar(), "conectado", "sin conexión")})
+    End Sub
+
+    Public Overrides ReadOnly Property GatewayType As PaymentGatewayManager.TipoPasarela
+        Get
+            Return PaymentGatewayManager.TipoPasarela.ClearOne
+        End Get
+    End Property
+
+    Public Overrides WriteOnly Property Printer As IDevicePrinter
+        Set(value As IDevicePrinter)
+            _printer = value
+        End Set
+    End Property
+
+    Public Overrides ReadOnly Property CurrentResult As PaymentGatewayManager.PaymentData
+        Get
+            Return _result
+        End Get
+    End Property
+
+    Public Overrides Function ProcessPayment(amount As Decimal, reference As String) As Boolean
+        Return Ejecutar(PaymentGatewayManager.Operacion.Venta, amount, reference)
+    End Function
+
+    Public Overrides Function ProcessRefund(amount As Decimal, originalPayment As PaymentGatewayManager.PaymentData, reference As String) As Boolean
+        Return Ejecutar(PaymentGatewayManager.Operacion.Devolucion, amount, If(originalPayment Is Nothing OrElse String.IsNullOrEmpty(originalPayment.ProviderReference), reference, originalPayment.ProviderReference))
+    End Function
+
+    ''' <summary>
+    ''' Sends the operation and reads the answer: result code "0" is accepted.
+    ''' </summary>
+    Private Function Ejecutar(operacion As PaymentGatewayManager.Operacion, importe As Decimal, referencia As String) As Boolean
+        _result = New PaymentGatewayManager.PaymentData With {.GatewayType = PaymentGatewayManager.TipoPasarela.ClearOne, .Operation = operacion, .Amount = importe, .Reference = referencia, .OperationDate = DateTime.Now}
+        _printer?.PrintOperation(operacion, importe)
+        Try
+            Dim campos() As String = _client.Enviar(operacion, importe, referencia)
+            _result.ResponseCode = campos(0)
+            If campos.Length > 1 Then _result.AuthCode = campos(1)
+            If campos.Length > 2 Then _result.CardNumber = campos(2)
+            If campos.Length > 3 Then _result.ResponseText = campos(3)
+            If campos.Length > 4 Then _result.ProviderReference = campos(4)
+            _result.Completed = (campos(0) = "0")
+            If Not _result.Completed Then _result.ErrorText = _result.ResponseText
+        Catch ex As Exception
+            _log.AnyadirMensaje(String.Format("CLEARONE: {0}", ex.Message))
+            _result.ErrorText = ex.Message
+        End Try
+        _printer?.ReportStatus(_result.Completed, GetStatusMessage())
+        Return _result.Completed
+    End Function
+
+    Public Overrides Function GetStatusMessage() As String
+        If _result Is Nothing Then Return ""
+        If _result.Completed Then Return _result.ResponseText
+        Return If(_result.ErrorText, "")
+    End Function
+
+    Public Overrides Function IsConnected() As Boolean
+        Return _client.Conectar()
+    End Function
+
+    ''' <summary>
+    ''' The ClearOne service drives its own card reader.
+    ''' </summary>
+    Protected Overrides Sub SetCardReaderEnabled(enabled As Boolean)
+    End Sub
 End Class
 
 Partial Public Class TerminalGateway
@@ -296,4 +378,94 @@ Partial Public Class TerminalGateway
     End Enum
 
 
+
+    ''' <summary>
+    ''' The POS terminal service at Servidor ("host" or "host:port"); isAndroid when it is the
+    ''' handheld's.
+    ''' </summary>
+    Public Sub New(ByVal Servidor As String, ByVal isAndroid As Boolean, ByVal log As CapaUtil.ILog)
+        _address = Servidor
+        _log = log
+        _gatewayType = If(isAndroid, PaymentGatewayManager.TipoPasarela.EcopaynetDesdeAndroid, PaymentGatewayManager.TipoPasarela.EcopaynetDesdeTPV)
+        _posClient = New EcopayPosClient(Servidor, log)
+    End Sub
+
+    Public Overrides ReadOnly Property GatewayType As PaymentGatewayManager.TipoPasarela
+        Get
+            Return _gatewayType
+        End Get
+    End Property
+
+    Public Overrides WriteOnly Property Printer As IDevicePrinter
+        Set(value As IDevicePrinter)
+            _printer = value
+        End Set
+    End Property
+
+    Public Overrides ReadOnly Property CurrentResult As PaymentGatewayManager.PaymentData
+        Get
+            Return _result
+        End Get
+    End Property
+
+    Public Overrides Function ProcessPayment(amount As Decimal, reference As String) As Boolean
+        Return Ejecutar(PaymentGatewayManager.Operacion.Venta, amount, reference, Function() _posClient.Sale(amount, reference))
+    End Function
+
+    Public Overrides Function ProcessRefund(amount As Decimal, originalPayment As PaymentGatewayManager.PaymentData, reference As String) As Boolean
+        Dim original As String = If(originalPayment Is Nothing, "", originalPayment.OperationNumber)
+        Return Ejecutar(PaymentGatewayManager.Operacion.Devolucion, amount, reference, Function() _posClient.Refund(amount, original, reference))
+    End Function
+
+    ''' <summary>
+    ''' Reads the terminal's answer: status 0 (Approved_Processed) is an accepted operation, any other
+    ''' is the refusal its enumErrorStatusTicket member names.
+    ''' </summary>
+    Private Function Ejecutar(operacion As PaymentGatewayManager.Operacion, importe As Decimal, referencia As String, llamada As Func(Of Newtonsoft.Json.Linq.JObject)) As Boolean
+        _result = New PaymentGatewayManager.PaymentData With {.GatewayType = _gatewayType, .Operation = operacion, .Amount = importe, .Reference = referencia, .OperationDate = DateTime.Now}
+        _printer?.PrintOperation(operacion, importe)
+        Try
+            Dim respuesta As Newtonsoft.Json.Linq.JObject = llamada()
+            _isConnected = True
+            Dim estado As Integer = CInt(If(respuesta("status"), 0))
+            _result.ResponseCode = estado.ToString()
+            _result.ResponseText = CType(estado, enumErrorStatusTicket).ToString()
+            _result.AuthCode = CStr(respuesta("authorisationCode"))
+            _result.Ticket = _result.AuthCode
+            _result.CardNumber = CStr(respuesta("cardNumber"))
+            _result.OperationNumber = CStr(respuesta("operation"))
+            _result.ProviderReference = _result.OperationNumber
+            _result.ResponseDetail = CStr(respuesta("message"))
+            _result.Completed = (estado = enumErrorStatusTicket.Approved_Processed)
+            If Not _result.Completed Then _result.ErrorText = If(_result.ResponseDetail, _result.ResponseText)
+        Catch ex As Exception
+            _isConnected = False
+            _log.AnyadirMensaje(String.Format("ECOPAY POS {0}: {1}", _address, ex.Message))
+            _result.ErrorText = ex.Message
+        End Try
+        _printer?.ReportStatus(_result.Completed, GetStatusMessage())
+        Return _result.Completed
+    End Function
+
+    Public Overrides Function GetStatusMessage() As String
+        If _result Is Nothing Then Return ""
+        If _result.Completed Then Return _result.ResponseText
+        Return If(_result.ErrorText, "")
+    End Function
+
+    Public Overrides Function IsConnected() As Boolean
+        _isConnected = _posClient.IsAvailable()
+        Return _isConnected
+    End Function
+
+    ''' <summary>
+    ''' The terminal drives its own card reader.
+    ''' </summary>
+    Protected Overrides Sub SetCardReaderEnabled(enabled As Boolean)
+    End Sub
+
+    Public Overrides Sub Dispose()
+        _posClient.Dispose()
+        MyBase.Dispose()
+    End Sub
 End Class
