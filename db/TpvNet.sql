@@ -2598,6 +2598,16 @@ CREATE TABLE [dbo].[Config_Export] (
 )
 GO
 
+CREATE TABLE [dbo].[Config_Export_Lineas] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Tabla] decimal(5, 0) NULL,
+    [Campo] varchar(255) NULL,
+    [Nombre] varchar(255) NULL,
+    CONSTRAINT [PK_Config_Export_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Config_Fidelizacion] (
     [Codigo] decimal(2, 0) NOT NULL,
     [Por_Cada_x_Euros] decimal(7, 2) NULL,

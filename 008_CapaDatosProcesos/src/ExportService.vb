@@ -204,6 +204,96 @@ Partial Public Class ExportService
 	End Function
 
 	''' <summary>
+	''' Writes one section of the template (its lines with Tabla = Seccion: the columns, in line order,
+	''' after the key columns ClavesSelect) for the rows of Tabla that Filtro selects, into
+	''' Prefijo + Tabla + "_" + yyyyMMdd of Fecha: XML for TipoExport 1, otherwise text with the
+	''' column names on the first line and the fields separated by Separador. Nivel is the callers'
+	''' section level (0: the table itself).
+	''' </summary>
+	''' <returns>Empty, or the message of the failed read or write.</returns>
+	Private Function SentenciaExportacion(Descripcion As String, Lineas As DsConfigExport.Config_Export_LineasDataTable, Tabla As String, Seccion As Decimal, Prefijo As String,
+										 Destino As DirectoryInfo, TipoExport As Decimal, Fecha As Date, Filtro As String, Nivel As Integer, Orden As String, Separador As String, ClavesSelect As String) As String
+		Return Exportar(Descripcion, Lineas, Tabla, Tabla, Seccion, Prefijo, Destino, TipoExport, Fecha, Filtro, Orden, Separador, ClavesSelect)
+	End Function
+
+	''' <summary>
+	''' The sales invoices of the day (their headers: section 80) with their lines (81) and due dates
+	''' (82), the lines and due dates read through their invoice's date.
+	''' </summary>
+	Private Function SentenciaExportacionFacturas(Lineas As DsConfigExport.Config_Export_LineasDataTable, Tabla As String, Prefijo As String, Destino As DirectoryInfo,
+												  TipoExport As Integer, Fecha As Date, Filtro As String, Orden As String, Separador As String, ClavesSelect As String) As String
+		Return ExportarFacturas(Lineas, Tabla, "FacturasVenta_Lineas", "FacturasVenta_Vto", "Num_Factura", 80, Prefijo, Destino, TipoExport, Fecha, Filtro, Orden, Separador, ClavesSelect)
+	End Function
+
+	''' <summary>
+	''' The purchase invoices received on the day (headers: section 60) with their lines (61) and
+	''' due dates (62).
+	''' </summary>
+	Private Function SentenciaExportacionFacturasC(Lineas As DsConfigExport.Config_Export_LineasDataTable, Tabla As String, Prefijo As String, Destino As DirectoryInfo,
+												   TipoExport As Integer, Fecha As Date, Filtro As String, Orden As String, Separador As String, ClavesSelect As String) As String
+		Return ExportarFacturas(Lineas, Tabla, "FacturasC_Lineas", "FacturasC_Vtos", "N_FRA", 60, Prefijo, Destino, TipoExport, Fecha, Filtro, Orden, Separador, ClavesSelect)
+	End Function
+
+	Private Function ExportarFacturas(Lineas As DsConfigExport.Config_Export_LineasDataTable, Cabecera As String, TablaLineas As String, TablaVtos As String, Numero As String, Seccion As Decimal,
+									  Prefijo As String, Destino As DirectoryInfo, TipoExport As Decimal, Fecha As Date, Filtro As String, Orden As String, Separador As String, ClavesSelect As String) As String
+		Dim Resultado As String = Exportar(Traduc(6865), Lineas, Cabecera, Cabecera, Seccion, Prefijo, Destino, TipoExport, Fecha, Filtro, Orden, Separador, ClavesSelect)
+		If Resultado.Length > 0 Then Return Resultado
+		For Each Detalle As Tuple(Of String, Decimal) In {Tuple.Create(TablaLineas, Seccion + 1), Tuple.Create(TablaVtos, Seccion + 2)}
+			Dim Origen As String = String.Format("{0} INNER JOIN {1} ON {0}.Serie = {1}.Serie AND {0}.{2} = {1}.{2}", Detalle.Item1, Cabecera, Numero)
+			Dim Claves As String = String.Format("{0}.Serie,{0}.{1},", Detalle.Item1, Numero)
+			Resultado = Exportar(Traduc(6866), Lineas, Origen, Detalle.Item1, Detalle.Item2, Prefijo, Destino, TipoExport, Fecha, Filtro.Replace("Fecha_", Cabecera & ".Fecha_"), Claves, Separador, Claves)
+			If Resultado.Length > 0 Then Return Resultado
+		Next
+		Return ""
+	End Function
+
+	Private Function Exportar(Descripcion As String, Lineas As DsConfigExport.Config_Export_LineasDataTable, Origen As String, Tabla As String, Seccion As Decimal, Prefijo As String,
+							  Destino As DirectoryInfo, TipoExport As Decimal, Fecha As Date, Filtro As String, Orden As String, Separador As String, ClavesSelect As String) As String
+		Dim Campos As New List(Of String)
+		For Each Clave As String In ClavesSelect.Split(","c)
+			If Clave.Trim.Length > 0 Then Campos.Add(If(Clave.Contains("."), Clave.Trim, Tabla & "." & Clave.Trim))
+		Next
+		For Each Linea As DsConfigExport.Config_Export_LineasRow In Lineas.Select(String.Format("Tabla = {0}", Seccion), "Linea")
+			If Linea.IsCampoNull OrElse Linea.Campo.Trim.Length = 0 Then Continue For
+			Dim Nombre As String = If(Linea.IsNombreNull OrElse Linea.Nombre.Trim.Length = 0, Linea.Campo.Trim, Linea.Nombre.Trim)
+			Campos.Add(String.Format("{0}.{1} AS [{2}]", Tabla, Linea.Campo.Trim, Nombre))
+		Next
+		' A section the template has no columns for is not exported.
+		If Campos.Count = ClavesSelect.Split(","c).Count(Function(c) c.Trim.Length > 0) Then Return ""
+
+		RaiseEvent Progress(Descripcion)
+		Dim Datos As New DataTable(Tabla)
+		Dim Ta As New zTableAdapter
+		Ta.Fill(Datos, String.Join(", ", Campos), Origen, Filtro, String.Join(",", Orden.Split(","c).Where(Function(c) c.Trim.Length > 0).Select(Function(c) If(c.Contains("."), c.Trim, Tabla & "." & c.Trim))), True, True, "")
+		If Ta.ErrorDescripcion.Length > 0 Then Return Ta.ErrorDescripcion
+
+		Dim Fichero As String = Path.Combine(Destino.FullName, String.Format("{0}{1}_{2:yyyyMMdd}.{3}", Prefijo, Tabla, Fecha, If(TipoExport = 1, "xml", "txt")))
+		Try
+			If TipoExport = 1 Then
+				Datos.WriteXml(Fichero, XmlWriteMode.WriteSchema)
+			Else
+				Using Escritor As New StreamWriter(Fichero, False, System.Text.Encoding.UTF8)
+					Escritor.WriteLine(String.Join(Separador, Datos.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
+					For Each Fila As DataRow In Datos.Rows
+						Escritor.WriteLine(String.Join(Separador, Fila.ItemArray.Select(Function(v) If(IsDBNull(v), "", Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)))))
+					Next
+				End Using
+			End If
+		Catch ex As Exception
+			Return String.Format("{0} {1}: {2}", Descripcion, Fichero, ex.Message)
+		End Try
+		Return ""
+	End Function
+
+	''' <summary>
+	''' The filter of a breakdown table (Prefijo is its name and a dot): terminals TermIni to TermFin
+	''' and dates FechaIni to FechaFin, both ends included.
+	''' </summary>
+	Private Function FiltroDesglose(Prefijo As String, TermIni As Integer, TermFin As Integer, FechaIni As Date, FechaFin As Date) As String
+		Return String.Format("{0}Terminal >= {1} AND {0}Terminal <= {2} AND {3}", Prefijo, TermIni, TermFin, zSQL.FechaEntre(Prefijo & "Fecha", FechaIni, FechaFin))
+	End Function
+
+	''' <summary>
 	''' Modulo que carga en datatable un conjunto de Articulos desgloseados según relación de uso de auxiliares.
 	''' Las agrupaciones de artículos se hacen SIEMPRE por la añadidura del código de auxiliar, por lo que
 	''' el resultado final contendrá al final SIEMPRE por cada grupo de artículos con posible auxiliar añadido,

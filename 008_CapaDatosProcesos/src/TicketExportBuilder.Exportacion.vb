@@ -11,7 +11,7 @@ Partial Public Class TicketExportBuilder
 
 
 #Region "Exportación documentos --> Tablas intermedias"
-	Private Contexto As SessionContext
+	Private Contexto As New SessionContext
 	''' <returns>Vacio si no ha habido problemas o un mensaje de error en caso contrario.</returns>
 	Public Function LoadTable(Plantilla As Decimal, Desde As DateTime, Hasta As DateTime, SoloNoSubidos As Boolean) As String
 
@@ -263,6 +263,69 @@ Partial Public Class TicketExportBuilder
 		' kind was enabled; the result is empty on success.
 		Return LoadExtraTables(WhereCab, TiposDoc)
 
+	End Function
+
+	''' <summary>
+	''' The rows of one table for one section of the template: the key columns, then the columns the
+	''' template's lines give for that section (Tabla = section), in line order, ordered by the keys.
+	''' </summary>
+	Private Function QueryTable(Lineas As Config_Export_LineasDataTable, Tabla As String, Seccion As Decimal, Filtro As String, Claves As String, Orden As String) As LoadResult
+		Return QueryTable(Lineas, Tabla, Tabla, Seccion, Filtro, Claves, Orden)
+	End Function
+
+	''' <summary>
+	''' As above, read from Origen (a join) with the template's columns taken from Tabla.
+	''' </summary>
+	Private Function QueryTable(Lineas As Config_Export_LineasDataTable, Origen As String, Tabla As String, Seccion As Decimal, Filtro As String, Claves As String, Orden As String) As LoadResult
+		Dim Campos As New List(Of String)(Claves.Split(","c).Where(Function(c) c.Trim.Length > 0))
+		For Each Linea As Config_Export_LineasRow In Lineas.Select(String.Format("Tabla = {0}", Seccion), "Linea")
+			If Linea.IsCampoNull OrElse Linea.Campo.Trim.Length = 0 Then Continue For
+			Dim Nombre As String = If(Linea.IsNombreNull OrElse Linea.Nombre.Trim.Length = 0, Linea.Campo.Trim, Linea.Nombre.Trim)
+			Dim Columna As String = String.Format("{0}.{1} AS [{2}]", Tabla, Linea.Campo.Trim, Nombre)
+			If Not Campos.Contains(Columna) Then Campos.Add(Columna)
+		Next
+		Dim Resultado As New DataTable(Tabla)
+		If Not Contexto.FillTable(Resultado, String.Join(", ", Campos), Origen, Filtro, New List(Of SqlClient.SqlParameter), Orden, True, True, "") Then
+			Return New LoadResult With {.ErrorMessage = String.Format("Error en la consulta SQL, por favor póngase en contacto con RENVEREL (TA Fill obteniendo {0})", Tabla)}
+		End If
+		Return New LoadResult With {.Table = Resultado}
+	End Function
+
+	''' <summary>
+	''' Adds to the set the sub-lines (supplements, menus, fast food, packs, treatments) of the
+	''' documents the header filter selects, one table each.
+	''' </summary>
+	''' <returns>Empty, or the message of the first failed read.</returns>
+	Private Function LoadSubLines(WhereCab As String, Destino As DataSet) As String
+		For Each Tabla As String In {"Documentos_Suplementos", "Documentos_Menus", "Documentos_FastFood", "Documentos_Packs", "Documentos_Tratamientos"}
+			Dim Origen As String = String.Format("Documentos_Cabecera INNER JOIN {0} ON Documentos_Cabecera.Serie = {0}.Serie AND Documentos_Cabecera.Numero = {0}.Numero", Tabla)
+			Dim SubLineas As New DataTable(Tabla)
+			If Not Contexto.FillTable(SubLineas, Tabla & ".*", Origen, WhereCab, New List(Of SqlClient.SqlParameter), "", True, True, "") Then
+				Return String.Format("Error en la consulta SQL, por favor póngase en contacto con RENVEREL (TA Fill obteniendo {0})", Tabla)
+			End If
+			If Destino.Tables.Contains(Tabla) Then Destino.Tables.Remove(Tabla)
+			Destino.Tables.Add(SubLineas)
+		Next
+		Return ""
+	End Function
+
+	''' <summary>
+	''' The index of the export (key 0, "Documentos"): the headers of every exported document, of the
+	''' enabled types only.
+	''' </summary>
+	''' <returns>Empty, or the message of the failed read.</returns>
+	Private Function LoadExtraTables(WhereCab As String, TiposDoc As List(Of Integer)) As String
+		Dim Documentos As New DataSet("Documentos")
+		Dim Cabeceras As New DataTable("Cabecera")
+		If TiposDoc.Count > 0 Then
+			Dim Filtro As String = String.Format("{0} AND Documentos_Cabecera.Tipo IN ({1})", WhereCab, String.Join(",", TiposDoc))
+			If Not Contexto.FillTable(Cabeceras, "Serie,Tipo,Numero,Terminal,Fecha", "Documentos_Cabecera", Filtro, New List(Of SqlClient.SqlParameter), "Serie,Numero", True, True, "") Then
+				Return "Error en la consulta SQL, por favor póngase en contacto con RENVEREL (TA Fill obteniendo Documentos_Cabecera)"
+			End If
+		End If
+		Documentos.Tables.Add(Cabeceras)
+		DataSetsByKind.Add(0, Documentos)
+		Return ""
 	End Function
 
 	''' <summary>

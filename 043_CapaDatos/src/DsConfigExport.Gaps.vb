@@ -9,6 +9,7 @@ Partial Public Class DsConfigExport
     Inherits Global.System.Data.DataSet
 
     Private tableConfig_Export As Config_ExportDataTable
+    Private tableConfig_Export_Lineas As Config_Export_LineasDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +27,14 @@ Partial Public Class DsConfigExport
     Public ReadOnly Property Config_Export() As Config_ExportDataTable
         Get
             Return Me.tableConfig_Export
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Config_Export_Lineas() As Config_Export_LineasDataTable
+        Get
+            Return Me.tableConfig_Export_Lineas
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsConfigExport
                 Me.tableConfig_Export.InitVars
             End If
         End If
+        Me.tableConfig_Export_Lineas = CType(MyBase.Tables("Config_Export_Lineas"),Config_Export_LineasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableConfig_Export_Lineas) Is Nothing) Then
+                Me.tableConfig_Export_Lineas.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsConfigExport
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableConfig_Export = New Config_ExportDataTable()
         MyBase.Tables.Add(Me.tableConfig_Export)
+        Me.tableConfig_Export_Lineas = New Config_Export_LineasDataTable()
+        MyBase.Tables.Add(Me.tableConfig_Export_Lineas)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -1057,4 +1074,316 @@ Partial Public Class DsConfigExport
             End Get
         End Property
     End Class
+    Public Delegate Sub Config_Export_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Config_Export_LineasRowChangeEvent)
+
+    Partial Public Class Config_Export_LineasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Config_Export_LineasRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnTabla As Global.System.Data.DataColumn
+        Private columnCampo As Global.System.Data.DataColumn
+        Private columnNombre As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Config_Export_Lineas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property TablaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTabla
+            End Get
+        End Property
+
+        Public ReadOnly Property CampoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCampo
+            End Get
+        End Property
+
+        Public ReadOnly Property NombreColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNombre
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Config_Export_LineasRow
+            Get
+                Return CType(Me.Rows(index),Config_Export_LineasRow)
+            End Get
+        End Property
+
+        Public Event Config_Export_LineasRowChanging As Config_Export_LineasRowChangeEventHandler
+
+        Public Event Config_Export_LineasRowChanged As Config_Export_LineasRowChangeEventHandler
+
+        Public Event Config_Export_LineasRowDeleting As Config_Export_LineasRowChangeEventHandler
+
+        Public Event Config_Export_LineasRowDeleted As Config_Export_LineasRowChangeEventHandler
+
+        Public Overloads Sub AddConfig_Export_LineasRow(ByVal row As Config_Export_LineasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddConfig_Export_LineasRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Tabla As Decimal, ByVal Campo As String, ByVal Nombre As String) As Config_Export_LineasRow
+            Dim rowConfig_Export_LineasRow As Config_Export_LineasRow = CType(Me.NewRow,Config_Export_LineasRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Tabla, Campo, Nombre}
+            rowConfig_Export_LineasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowConfig_Export_LineasRow)
+            Return rowConfig_Export_LineasRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As Config_Export_LineasRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),Config_Export_LineasRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Config_Export_LineasDataTable = CType(MyBase.Clone,Config_Export_LineasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Config_Export_LineasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnTabla = MyBase.Columns("Tabla")
+            Me.columnCampo = MyBase.Columns("Campo")
+            Me.columnNombre = MyBase.Columns("Nombre")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnTabla = New Global.System.Data.DataColumn("Tabla", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTabla)
+            Me.columnCampo = New Global.System.Data.DataColumn("Campo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCampo)
+            Me.columnNombre = New Global.System.Data.DataColumn("Nombre", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNombre)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewConfig_Export_LineasRow() As Config_Export_LineasRow
+            Return CType(Me.NewRow,Config_Export_LineasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Config_Export_LineasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Config_Export_LineasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Config_Export_LineasRowChanged(Me, New Config_Export_LineasRowChangeEvent(CType(e.Row,Config_Export_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Config_Export_LineasRowChanging(Me, New Config_Export_LineasRowChangeEvent(CType(e.Row,Config_Export_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Config_Export_LineasRowDeleted(Me, New Config_Export_LineasRowChangeEvent(CType(e.Row,Config_Export_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Config_Export_LineasRowDeleting(Me, New Config_Export_LineasRowChangeEvent(CType(e.Row,Config_Export_LineasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveConfig_Export_LineasRow(ByVal row As Config_Export_LineasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Config_Export_LineasRow
+        Inherits Global.System.Data.DataRow
+        Private tableConfig_Export_Lineas As Config_Export_LineasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableConfig_Export_Lineas = CType(Me.Table,Config_Export_LineasDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_Export_Lineas.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Config_Export_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_Export_Lineas.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_Export_Lineas.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableConfig_Export_Lineas.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_Export_Lineas.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Config_Export_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_Export_Lineas.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_Export_Lineas.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableConfig_Export_Lineas.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Tabla() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_Export_Lineas.TablaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tabla' in table 'Config_Export_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_Export_Lineas.TablaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTablaNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_Export_Lineas.TablaColumn)
+        End Function
+
+        Public Sub SetTablaNull()
+            Me(Me.tableConfig_Export_Lineas.TablaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Campo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_Export_Lineas.CampoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Campo' in table 'Config_Export_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_Export_Lineas.CampoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCampoNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_Export_Lineas.CampoColumn)
+        End Function
+
+        Public Sub SetCampoNull()
+            Me(Me.tableConfig_Export_Lineas.CampoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Nombre() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableConfig_Export_Lineas.NombreColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nombre' in table 'Config_Export_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableConfig_Export_Lineas.NombreColumn) = value
+            End Set
+        End Property
+
+        Public Function IsNombreNull() As Boolean
+            Return Me.IsNull(Me.tableConfig_Export_Lineas.NombreColumn)
+        End Function
+
+        Public Sub SetNombreNull()
+            Me(Me.tableConfig_Export_Lineas.NombreColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Config_Export_LineasRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Config_Export_LineasRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Config_Export_LineasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Config_Export_LineasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
