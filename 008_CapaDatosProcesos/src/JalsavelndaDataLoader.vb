@@ -410,4 +410,140 @@ Articulos_Perfil.Perfil = VistaJalsavelndaArticulosPerfil.Perfil And Articulos_P
     ''' </summary>
     Public Sub Dispose() Implements IDisposable.Dispose
     End Sub
+
+    ''' <summary>
+    ''' A loader whose images go under directorio (a folder per profile: perfilN\plus, caras,
+    ''' alergenos); etiquetaPerfil prefixes the images' published addresses; web selects the data of
+    ''' the web menu (SyleNex images, associated subdepartments, allergen icons).
+    ''' </summary>
+    Public Sub New(ByVal directorio As DirectoryInfo, ByVal etiquetaPerfil As String, ByVal web As Boolean)
+        RootDirectory = directorio
+        rutaGraficoServerPerfiles = etiquetaPerfil
+        DatosJalsavelnda_WEB = web
+        AdjuntosPerfiles = New Dictionary(Of Integer, DsArticulosJalsavelnda)
+        _RutasGraficosPerfilesOriginalServer = New Dictionary(Of String, String)
+        _RutasGraficosPerfilesCarasOriginalServer = New Dictionary(Of String, String)
+        _RutasIconosAlergenosOriginalServer = New Dictionary(Of String, String)
+    End Sub
+
+    ''' <summary>
+    ''' The profile's image folders (created when missing) and the published address of each.
+    ''' </summary>
+    Private Sub GenerarAdjuntosJalsavelnda(codPerfil As Integer)
+        Dim carpetaPerfil As String = String.Format("perfil{0}", codPerfil)
+        Dim etiqueta As String = If(String.IsNullOrEmpty(rutaGraficoServerPerfiles), "", rutaGraficoServerPerfiles.TrimEnd("/"c) & "/")
+        DirInfoJalsavelndaGenerados = RootDirectory.CreateSubdirectory(carpetaPerfil)
+        DirInfoJalsavelndaAdjuntos = DirInfoJalsavelndaGenerados.CreateSubdirectory("plus")
+        DirInfoJalsavelndaAdjuntosCaras = DirInfoJalsavelndaGenerados.CreateSubdirectory("caras")
+        DirInfoJalsavelndaAlergenos = DirInfoJalsavelndaGenerados.CreateSubdirectory("alergenos")
+        RutaGraficoServerArticulos = String.Format("{0}{1}/plus", etiqueta, carpetaPerfil)
+        RutaGraficoServerArticulosAmpliados = RutaGraficoServerArticulos
+        RutaIconosAlergenosServer = String.Format("{0}{1}/alergenos", etiqueta, carpetaPerfil)
+        rutaGraficoServerPerfiles = String.Format("{0}{1}/caras", etiqueta, carpetaPerfil)
+    End Sub
+
+    ''' <summary>
+    ''' Copies an image into destino under the code's name, reduced to the settings' maximum size
+    ''' (when one is set and the file is larger than TamanyoFicheroParaIgnorarRecorte). Returns the
+    ''' copy's file name, or "" when the image cannot be read.
+    ''' </summary>
+    Private Function CopiarAdjuntoPerfil(codigo As Decimal, rutaOrigen As String, ctrl As ControlSyncImagenes, destino As DirectoryInfo) As String
+        Try
+            If String.IsNullOrEmpty(rutaOrigen) OrElse Not File.Exists(rutaOrigen) Then Return ""
+            Dim nombre As String = codigo.ToString(Globalization.CultureInfo.InvariantCulture) & Path.GetExtension(rutaOrigen)
+            Dim rutaDestino As String = Path.Combine(destino.FullName, nombre)
+            Dim origen As New FileInfo(rutaOrigen)
+            If ctrl.MaxWidth <= 0 OrElse ctrl.MaxHeight <= 0 OrElse origen.Length <= ctrl.TamanyoFicheroParaIgnorarRecorte Then
+                origen.CopyTo(rutaDestino, True)
+            Else
+                Using imagen As System.Drawing.Image = System.Drawing.Image.FromFile(rutaOrigen)
+                    Dim escala As Double = Math.Min(1.0, Math.Min(ctrl.MaxWidth / imagen.Width, ctrl.MaxHeight / imagen.Height))
+                    Using reducida As New System.Drawing.Bitmap(imagen, Math.Max(1, CInt(imagen.Width * escala)), Math.Max(1, CInt(imagen.Height * escala)))
+                        reducida.Save(rutaDestino, imagen.RawFormat)
+                    End Using
+                End Using
+            End If
+            ctrl.FechaUltimaSyncronizacion = DateTime.Now
+            If destino.FullName = DirInfoJalsavelndaAdjuntosCaras?.FullName Then HuboCambiosEnCara1 = True
+            Return nombre
+        Catch ex As Exception
+            Return ""
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' The portion's five prices with its five discounts applied.
+    ''' </summary>
+    Private Shared Sub RecalcularPreciosProporcionConDescuento(fila As ProprocionesJalsavelndaRow)
+        fila.PrecioConDto1 = zDecimales.FPrecio(fila.PVP1 - fila.PVP1 * fila.Dto1 / 100D)
+        fila.PrecioConDto2 = zDecimales.FPrecio(fila.PVP2 - fila.PVP2 * fila.Dto2 / 100D)
+        fila.PrecioConDto3 = zDecimales.FPrecio(fila.PVP3 - fila.PVP3 * fila.Dto3 / 100D)
+        fila.PrecioConDto4 = zDecimales.FPrecio(fila.PVP4 - fila.PVP4 * fila.Dto4 / 100D)
+        fila.PrecioConDto5 = zDecimales.FPrecio(fila.PVP5 - fila.PVP5 * fila.Dto5 / 100D)
+    End Sub
+
+    ''' <summary>
+    ''' The loaded profile's rows of a table that the filter selects, in the given order; tables that
+    ''' carry a language (Codigo_Idioma) give only that language's rows.
+    ''' </summary>
+    Private Function Filas(tabla As DataTable, idioma As Integer, filtro As String, Optional orden As String = "") As DataRow()
+        If tabla.Columns.Contains("Codigo_Idioma") Then filtro = String.Format("({0}) AND Codigo_Idioma = {1}", If(filtro = "", "1=1", filtro), idioma)
+        Return tabla.Select(filtro, orden)
+    End Function
+
+    Private ReadOnly Property Perfil As DsArticulosJalsavelnda
+        Get
+            Return AdjuntosPerfiles(1)
+        End Get
+    End Property
+
+    ''' <summary>The profile's departments.</summary>
+    Public Function bksn(idioma As Integer) As VistaJalsavelndaDepartamentosPerfilRow()
+        Return Filas(Perfil.VistaJalsavelndaDepartamentosPerfil, idioma, "").Cast(Of VistaJalsavelndaDepartamentosPerfilRow).ToArray()
+    End Function
+
+    ''' <summary>The subdepartments associated with a department.</summary>
+    Public Function adkb(idioma As Integer, departamento As Object) As VistaJalsavelndaDepAsociadosPerfilRow()
+        Return Filas(Perfil.VistaJalsavelndaDepAsociadosPerfil, idioma, String.Format("Cod_Departamento = '{0}'", departamento)).Cast(Of VistaJalsavelndaDepAsociadosPerfilRow).ToArray()
+    End Function
+
+    ''' <summary>The groups of a comment profile.</summary>
+    Public Function adkb(idioma As Integer, perfilComentarios As Integer) As VistaJalsavelndaGruposComentarioRow()
+        Return Filas(Perfil.VistaJalsavelndaGruposComentario, idioma, String.Format("PerfilComentarios = {0}", perfilComentarios)).Cast(Of VistaJalsavelndaGruposComentarioRow).ToArray()
+    End Function
+
+    ''' <summary>The comments of a group of a comment profile.</summary>
+    Public Function adkb(idioma As Integer, perfilComentarios As Integer, grupo As Integer) As VistaJalsavelndaComentariosRow()
+        Return Filas(Perfil.VistaJalsavelndaComentarios, idioma, String.Format("PerfilComentarios = {0} AND Codigo_Grupo = {1}", perfilComentarios, grupo)).Cast(Of VistaJalsavelndaComentariosRow).ToArray()
+    End Function
+
+    ''' <summary>The articles of a department, in screen order.</summary>
+    Public Function bksp(idioma As Integer, departamento As Decimal) As VistaJalsavelndaArticulosPerfilRow()
+        Return Filas(Perfil.VistaJalsavelndaArticulosPerfil, idioma, String.Format("Cod_Depto_Venta = {0}", departamento), "Posicion_Pantalla").Cast(Of VistaJalsavelndaArticulosPerfilRow).ToArray()
+    End Function
+
+    ''' <summary>The supplements of a supplement profile, in line order.</summary>
+    Public Function bksq(idioma As Integer, perfilSuplementos As Decimal) As VistaJalsavelndaSuplementosRow()
+        Return Filas(Perfil.VistaJalsavelndaSuplementos, idioma, String.Format("CodigoPerfilSupl = {0}", perfilSuplementos), "Linea").Cast(Of VistaJalsavelndaSuplementosRow).ToArray()
+    End Function
+
+    ''' <summary>The allergens of an article.</summary>
+    Public Function bksr(idioma As Integer, articulo As Decimal) As VistaJalsavelndaAlergenosRow()
+        Return Filas(Perfil.VistaJalsavelndaAlergenos, idioma, String.Format("Cod_Articulo = {0}", articulo)).Cast(Of VistaJalsavelndaAlergenosRow).ToArray()
+    End Function
+
+    ''' <summary>The portions of an article, in portion order.</summary>
+    Public Function bkss(idioma As Integer, articulo As Decimal) As ProprocionesJalsavelndaRow()
+        Return Filas(Perfil.ProprocionesJalsavelnda, idioma, String.Format("CodigoArticulo = {0}", articulo), "NumProporcion").Cast(Of ProprocionesJalsavelndaRow).ToArray()
+    End Function
+
+    ''' <summary>The groups of a menu.</summary>
+    Public Function bkst(idioma As Integer, menu As Integer) As VistaJalsavelndaGruposDeMenuPerfilRow()
+        Return Filas(Perfil.VistaJalsavelndaGruposDeMenuPerfil, idioma, String.Format("CodigoMenu = {0}", menu), "IndiceGrupo").Cast(Of VistaJalsavelndaGruposDeMenuPerfilRow).ToArray()
+    End Function
+
+    ''' <summary>The dishes of a group of a menu, in line order.</summary>
+    Public Function bksu(idioma As Integer, menu As Integer, grupo As Integer) As VistaJalsavelndaPlatosMenuPerfilRow()
+        Return Filas(Perfil.VistaJalsavelndaPlatosMenuPerfil, idioma, String.Format("CodigoMenu = {0} AND IndiceGrupo = {1}", menu, grupo), "Linea").Cast(Of VistaJalsavelndaPlatosMenuPerfilRow).ToArray()
+    End Function
 End Class
