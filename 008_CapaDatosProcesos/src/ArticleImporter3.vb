@@ -447,56 +447,56 @@ Siguiente:
             '
             ocClienteSDO.Nuevo(oDcPlus_GP_ClienteSDO_Gastro.CampoCodigo(1))
 
-            ocClienteSDO.agok.Nombre = oDcPlus_GP_ClienteSDO_Gastro.CampoString(2)
-            ocClienteSDO.agok.Nombre_Fiscal_Largo = ""
+            ocClienteSDO.Registro.Nombre = oDcPlus_GP_ClienteSDO_Gastro.CampoString(2)
+            ocClienteSDO.Registro.Nombre_Fiscal_Largo = ""
             ' Billing and shipping addresses both point to the default street 99. The source
             ' address is kept only as text.
-            ocClienteSDO.agok.Codigo_Calle = 99
-            ocClienteSDO.agok.Direccion = oDcPlus_GP_ClienteSDO_Gastro.CampoString(3) 'Dirección
+            ocClienteSDO.Registro.Codigo_Calle = 99
+            ocClienteSDO.Registro.Direccion = oDcPlus_GP_ClienteSDO_Gastro.CampoString(3) 'Dirección
 
             ' There is no source house number, so "0" is used. It lies inside street 99's even
             ' range.
-            ocClienteSDO.agok.Numero = "0"
+            ocClienteSDO.Registro.Numero = "0"
 
-            ocClienteSDO.agok.Codigo_Postal = oDcPlus_GP_ClienteSDO_Gastro.CampoString(5)
-            ocClienteSDO.agok.Poblacion = oDcPlus_GP_ClienteSDO_Gastro.CampoString(4)
+            ocClienteSDO.Registro.Codigo_Postal = oDcPlus_GP_ClienteSDO_Gastro.CampoString(5)
+            ocClienteSDO.Registro.Poblacion = oDcPlus_GP_ClienteSDO_Gastro.CampoString(4)
 
-            ocClienteSDO.agok.Tel_Fijo = oDcPlus_GP_ClienteSDO_Gastro.CampoString(7) 'Teléfono
-            ocClienteSDO.agok.Tel_Movil = oDcPlus_GP_ClienteSDO_Gastro.CampoString(8) 'Móvil
-            ocClienteSDO.agok.Nif = oDcPlus_GP_ClienteSDO_Gastro.CampoString(9)  'NIF
+            ocClienteSDO.Registro.Tel_Fijo = oDcPlus_GP_ClienteSDO_Gastro.CampoString(7) 'Teléfono
+            ocClienteSDO.Registro.Tel_Movil = oDcPlus_GP_ClienteSDO_Gastro.CampoString(8) 'Móvil
+            ocClienteSDO.Registro.Nif = oDcPlus_GP_ClienteSDO_Gastro.CampoString(9)  'NIF
 
-            ocClienteSDO.agok.Notas = oDcPlus_GP_ClienteSDO_Gastro.CampoString(14)
+            ocClienteSDO.Registro.Notas = oDcPlus_GP_ClienteSDO_Gastro.CampoString(14)
 
-            ocClienteSDO.agok.Codigo_Calle_Envio = 99
+            ocClienteSDO.Registro.Codigo_Calle_Envio = 99
 
-            ocClienteSDO.agok.Direccion_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(12)
+            ocClienteSDO.Registro.Direccion_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(12)
 
-            ocClienteSDO.agok.Numero_Envio = "0"
+            ocClienteSDO.Registro.Numero_Envio = "0"
 
             ' The shipping postcode and town repeat the billing fields 5 and 4. Both shipping
             ' phones take field 13.
-            ocClienteSDO.agok.Codigo_Postal_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(5)
-            ocClienteSDO.agok.Poblacion_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(4)
+            ocClienteSDO.Registro.Codigo_Postal_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(5)
+            ocClienteSDO.Registro.Poblacion_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(4)
 
-            ocClienteSDO.agok.Tel_Fijo_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(13)
-            ocClienteSDO.agok.Tel_Movil_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(13)
-            ocClienteSDO.agok.Entrega_Cliente = 0
+            ocClienteSDO.Registro.Tel_Fijo_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(13)
+            ocClienteSDO.Registro.Tel_Movil_Envio = oDcPlus_GP_ClienteSDO_Gastro.CampoString(13)
+            ocClienteSDO.Registro.Entrega_Cliente = 0
             '-----------------------------------------------------------------------------------
-            ocClienteSDO.agok.Nota_Ultimo_Pedido1 = ""
-            ocClienteSDO.agok.Nota_Ultimo_Pedido2 = ""
-            ocClienteSDO.agok.Nota_Ultimo_Pedido3 = ""
-            ocClienteSDO.agok.Nota_Ultimo_Pedido4 = ""
-            ocClienteSDO.agok.Tipo_Ultimo_Consumo = 0
-            ocClienteSDO.agok.Numero_Ultimo_Consumo = 0
-            ocClienteSDO.agok.Terminal_Ultimo_Consumo = 0
-            ocClienteSDO.agok.Serie_Ultimo_Consumo = ""
+            ocClienteSDO.Registro.Nota_Ultimo_Pedido1 = ""
+            ocClienteSDO.Registro.Nota_Ultimo_Pedido2 = ""
+            ocClienteSDO.Registro.Nota_Ultimo_Pedido3 = ""
+            ocClienteSDO.Registro.Nota_Ultimo_Pedido4 = ""
+            ocClienteSDO.Registro.Tipo_Ultimo_Consumo = 0
+            ocClienteSDO.Registro.Numero_Ultimo_Consumo = 0
+            ocClienteSDO.Registro.Terminal_Ultimo_Consumo = 0
+            ocClienteSDO.Registro.Serie_Ultimo_Consumo = ""
             ' The minimum date marks a client with no recorded consumption.
-            ocClienteSDO.agok.Fecha_Ultimo_Consumo = CapaUtil.zSQL.FechaMinima()
-            ocClienteSDO.agok.E_Mail = ""
-            ocClienteSDO.agok.Enviar_Documentacion_Email = False
-            ocClienteSDO.agok.TipoDocumento_Cliente = 1
-            ocClienteSDO.agok.Codigo_Pulsera = ""
-            ocClienteSDO.agok.CodigoPaisResidencia_Cliente = 0
+            ocClienteSDO.Registro.Fecha_Ultimo_Consumo = CapaUtil.zSQL.FechaMinima()
+            ocClienteSDO.Registro.E_Mail = ""
+            ocClienteSDO.Registro.Enviar_Documentacion_Email = False
+            ocClienteSDO.Registro.TipoDocumento_Cliente = 1
+            ocClienteSDO.Registro.Codigo_Pulsera = ""
+            ocClienteSDO.Registro.CodigoPaisResidencia_Cliente = 0
             '
             For Each oDrlPlus_GP_ClienteSDO_Gastro In oDtlClientesSDOGastro.Select(String.Concat("Codigo=", oDcPlus_GP_ClienteSDO_Gastro.CampoCodigo(1)))
                 oDcPlus_lGP_ClienteSDO_Gastro.Enlazar(oDrlPlus_GP_ClienteSDO_Gastro)
@@ -504,24 +504,24 @@ Siguiente:
                 ' ignored. If a type appears twice, the later line overwrites the earlier one.
                 Select Case oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(10)
                     Case 1
-                        ocClienteSDO.agok.Importe_Ultimo_Consumo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                        ocClienteSDO.Registro.Importe_Ultimo_Consumo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
                     Case 2
-                        ocClienteSDO.agok.Total_Ventas_Mes = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                        ocClienteSDO.Registro.Total_Ventas_Mes = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
                     Case 3
-                        ocClienteSDO.agok.Total_Ventas_Anyo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                        ocClienteSDO.Registro.Total_Ventas_Anyo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
                     Case 4
-                        ocClienteSDO.agok.Total_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                        ocClienteSDO.Registro.Total_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
                     Case 5
-                        ocClienteSDO.agok.Numero_Ventas_Mes = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                        ocClienteSDO.Registro.Numero_Ventas_Mes = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
                     Case 6
-                        ocClienteSDO.agok.Numero_Ventas_Anyo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                        ocClienteSDO.Registro.Numero_Ventas_Anyo = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
                     Case 7
-                        ocClienteSDO.agok.Numero_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
+                        ocClienteSDO.Registro.Numero_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(6)
                 End Select
                 ' Month and year are overwritten by every line, so the last line selected for the
                 ' client decides them.
-                ocClienteSDO.agok.Mes_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(8)
-                ocClienteSDO.agok.Anyo_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(9)
+                ocClienteSDO.Registro.Mes_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(8)
+                ocClienteSDO.Registro.Anyo_Ventas = oDcPlus_lGP_ClienteSDO_Gastro.CampoDecimal(9)
             Next oDrlPlus_GP_ClienteSDO_Gastro
 
             ' Unlike employees, no column is patched here. Any column in error logs the client and
@@ -529,7 +529,7 @@ Siguiente:
             While Not ocClienteSDO.Grabar()
                 Dim Columnas_Mal() As System.Data.DataColumn
 
-                Columnas_Mal = ocClienteSDO.agok.GetColumnsInError()
+                Columnas_Mal = ocClienteSDO.Registro.GetColumnsInError()
 
                 ' A failure with no column in error stops the whole import with the exception
                 ' text. Clients saved earlier are not undone here.

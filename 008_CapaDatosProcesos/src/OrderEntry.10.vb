@@ -392,7 +392,7 @@ Partial Public Class OrderEntry
                                 ' the refreshed balance goes into the saved document.
                                 If _configuration.HasLoyalty AndAlso creditNote.Cabecera.Codigo_Cliente > 0D Then
                                     If creditNote.Cabecera.Servicio_Domicilio Then
-                                        Dim client As ClientEditor = ClientEditor.blal(creditNote.Cabecera.Codigo_Cliente)
+                                        Dim client As ClientEditor = ClientEditor.LeerCliente(creditNote.Cabecera.Codigo_Cliente)
                                         If client IsNot Nothing AndAlso client.HayDatos() Then
                                             If creditNote.Cabecera.Total_Puntos <> 0D OrElse creditNote.Cabecera.Total_Puntos_Regalo <> 0D Then
                                                 Dim pointsError As String = ""
@@ -400,11 +400,11 @@ Partial Public Class OrderEntry
                                                 ' Total_Puntos_Regalo, so 40 and 10 give 30. A
                                                 ' failure is only reported, and Puntos_Acumulados is
                                                 ' still refreshed.
-                                                If Not ClientEditor.agol(client.agok.Codigo, creditNote.Cabecera.Total_Puntos - creditNote.Cabecera.Total_Puntos_Regalo, _sessionDate, creditNote.Cabecera.Terminal, pointsError) Then
+                                                If Not ClientEditor.AnotarPuntos(client.Registro.Codigo, creditNote.Cabecera.Total_Puntos - creditNote.Cabecera.Total_Puntos_Regalo, _sessionDate, creditNote.Cabecera.Terminal, pointsError) Then
                                                     MessageBoxError(Traducs.Traducs.Traduc(9391) & vbCrLf & pointsError, False, False)
                                                 End If
                                             End If
-                                            creditNote.Cabecera.Puntos_Acumulados = ClientEditor.agol(client.agok.Codigo, String.Empty)
+                                            creditNote.Cabecera.Puntos_Acumulados = ClientEditor.PuntosAcumulados(client.Registro.Codigo, String.Empty)
                                         End If
                                     Else
                                         Dim customer As CustomerMaintenance = CustomerMaintenance.LeerCliente(creditNote.Cabecera.Codigo_Cliente)

@@ -282,18 +282,18 @@ Partial Public Class OrderEntry
                 ' Delivery customers go through ClientEditor and the rest through
                 ' CustomerMaintenance. Both paths run the same steps.
                 If abono.Cabecera.Servicio_Domicilio Then
-                    Dim Cliente As ClientEditor = ClientEditor.blal(abono.Cabecera.Codigo_Cliente)
+                    Dim Cliente As ClientEditor = ClientEditor.LeerCliente(abono.Cabecera.Codigo_Cliente)
                     If Cliente IsNot Nothing AndAlso Cliente.HayDatos() Then
                         If abono.Cabecera.Total_Puntos <> 0 OrElse abono.Cabecera.Total_Puntos_Regalo <> 0 Then
                             Dim errPuntos As String = ""
                             ' The points sent are Total_Puntos minus Total_Puntos_Regalo, so 120
                             ' and 20 give 100. A failure is reported but does not stop the credit
                             ' note, and Puntos_Acumulados is read back either way.
-                            If Not ClientEditor.agol(Cliente.agok.Codigo, abono.Cabecera.Total_Puntos - abono.Cabecera.Total_Puntos_Regalo, _sessionDate, abono.Cabecera.Terminal, errPuntos) Then
+                            If Not ClientEditor.AnotarPuntos(Cliente.Registro.Codigo, abono.Cabecera.Total_Puntos - abono.Cabecera.Total_Puntos_Regalo, _sessionDate, abono.Cabecera.Terminal, errPuntos) Then
                                 MessageBoxError(Traduc(9391) & vbCrLf & errPuntos, False, False)
                             End If
                         End If
-                        abono.Cabecera.Puntos_Acumulados = ClientEditor.agol(Cliente.agok.Codigo, String.Empty)
+                        abono.Cabecera.Puntos_Acumulados = ClientEditor.PuntosAcumulados(Cliente.Registro.Codigo, String.Empty)
                     End If
                 Else
                     Dim Cliente As CustomerMaintenance = CustomerMaintenance.LeerCliente(abono.Cabecera.Codigo_Cliente)
@@ -602,11 +602,11 @@ Partial Public Class OrderEntry
             Dim tipoEspecial As TiposFPEspeciales = _configuration.ObtenerTipoFormaPagoEspecial(pago.Forma_Pago, True)
             Select Case tipoEspecial
                 Case TiposFPEspeciales.PasarelaDePago
-                    CardPaymentService.ajyv(pago.MetaInfo, documento.Cabecera.Serie, documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha)
+                    CardPaymentService.ConfirmarPago(pago.MetaInfo, documento.Cabecera.Serie, documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha)
                     ' Saldo_Tarjeta was zeroed before the loop, so the first Visa payment sets the
                     ' card balance and later ones leave it alone.
                     If documento.Cabecera.Saldo_Tarjeta = 0 Then
-                        documento.Cabecera.Saldo_Tarjeta = CardPaymentService.ajyy(pago.MetaInfo)
+                        documento.Cabecera.Saldo_Tarjeta = CardPaymentService.ObtenerSaldo(pago.MetaInfo)
                     End If
                 Case TiposFPEspeciales.ChequeRegalo
                     vale = VoucherPayment.rts(pago.MetaInfo)
