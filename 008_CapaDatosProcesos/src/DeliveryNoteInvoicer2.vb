@@ -73,7 +73,7 @@ Partial Public Class DeliveryNoteInvoicer2
         EliminarTemporales(Serie)
         EliminarTemporales(Serie_Fac)
         EliminarTemporales(vVentaTabla)
-        If AppConfig.Opciones.EsHosteleria AndAlso Series_Facturar IsNot Nothing Then
+        If AppConfiguration.SectorHosteleria() AndAlso Series_Facturar IsNot Nothing Then
             EliminarTemporales(Series_Facturar)
         End If
 

@@ -382,7 +382,7 @@ Partial Public Class OrderEntry
                                 End If
                                 ' And evaluates both sides. nmg is skipped only when atfe is set
                                 ' and the credit note total is exactly zero.
-                                If Not (AppConfig.SessionSettings.atfe And creditNote.Cabecera.Total_Con_Propina = 0D) Then
+                                If Not (AppConfig.SessionSettings.NoAbrirCajonSinImporte And creditNote.Cabecera.Total_Con_Propina = 0D) Then
                                     Dim session As New CashierSession(creditNote, Me)
                                     nmg(True, session)
                                 End If

@@ -261,7 +261,7 @@ Partial Public Class OrderEntry
 
         ' The drawer opens at most once, on the first payment whose method rlo accepts. It does
         ' not open at all when atfe is set and the credit note totals zero.
-        If Not (AppConfig.SessionSettings.atfe And abono.Cabecera.Total_Con_Propina = 0) Then
+        If Not (AppConfig.SessionSettings.NoAbrirCajonSinImporte And abono.Cabecera.Total_Con_Propina = 0) Then
             For Each rowPago As Documentos_PagosRow In abono.Lin(8).Select()
                 If _configuration.rlo(rowPago.Forma_Pago) Then
                     Dim sesion As New CashierSession(abono, Me)
@@ -383,7 +383,7 @@ Partial Public Class OrderEntry
         ' Printing is skipped when atff is set and the total is zero. Tickets and cash register
         ' entries print only if the terminal prints tickets or the user agrees (default No). Other
         ' types always print.
-        If Not (AppConfig.enj.atff And abono.Cabecera.Total_Con_Propina = 0) Then
+        If Not (AppConfig.SessionSettings.NoAbrirCajonSinImporte And abono.Cabecera.Total_Con_Propina = 0) Then
             If tipoAbono = TiposDocumento.TicketBarra OrElse tipoAbono = TiposDocumento.RegistroCaja Then
                 If _configuration.TerminalSettings.Imprimir_Ticket OrElse MessageBoxPregunta(Traduc(13257), MessageBoxButtons.YesNo, DialogResult.No) = DialogResult.Yes Then
                     PrintDocument(abono, True, False, False, False, False, False, False)

@@ -568,7 +568,7 @@ Partial Public Class OrderEntry
     If Not skipPrompts AndAlso Not approximateWeight Then
       ' A False result from the scale cancels the line before any stock check.
       If Not ScaleLock.VenderPLU(CashDesk.Codigo, isWeight, displayDescription, priceCalculator.Result.rsa, requestWeight,
-                                 units, tare, isPresetTare, weighedAmount, scaleFlag, _isWeighing, AppConfig.eoy.atim) Then
+                                 units, tare, isPresetTare, weighedAmount, scaleFlag, _isWeighing, AppConfig.Settings.WeighingOptions) Then
         Return Nothing
       End If
 

@@ -1044,7 +1044,7 @@ Partial Public Class SalesNoteMaintenance
                 Lin(1).Rows.Add(DRW)
 
                 'hosteleria: ya que no utilizamos la gestión de COMANDAS_LINEAS para hacer determinadas líneas.
-                If AppConfig.Modulos.Hosteleria = True Then
+                If AppConfiguration.SectorHosteleria() = True Then
                     If DRComanda.Suplemento <> 0 Then
                         Dim DRE As DsAlbaranesGestion.AlbaranesVenta_LineasRow
 
@@ -1368,7 +1368,7 @@ Partial Public Class SalesNoteMaintenance
                     ' _CopiandoComanda for this. Treatment and voucher articles are always
                     ' rejected. If several apply, the last check in this order decides the
                     ' message.
-                    If Not _CopiandoComanda OrElse Not AppConfig.Modulos.Hosteleria Then
+                    If Not _CopiandoComanda OrElse Not AppConfiguration.SectorHosteleria() Then
                         If Art.Datos.CodigoAsocPack > 0 Then
                             MensajeVenta = Traducs.Traducs.Traduc(15425)
                         End If
