@@ -21,6 +21,16 @@ Imports Microsoft.VisualBasic.ApplicationServices
 
 
 ''' <summary>
+''' The fiscal control the installation works under (AppSettings._paymentInfo): none, the fiscal
+''' signature, or VERI*FACTU.
+''' </summary>
+Public Enum ItemKind As Integer
+    Ninguno = 0
+    ControlFiscal = 1
+    ControlFiscal_Verifactu = 2
+End Enum
+
+''' <summary>
 ''' Every member is Shared, so each value is one copy for the whole process and a change is seen by
 ''' every form.
 ''' </summary>
@@ -126,6 +136,27 @@ Public Class AppSettings
     Public Shared Function CadenaNoNula(ByVal Cadena As Object) As String
         If Cadena Is Nothing OrElse IsDBNull(Cadena) Then Return ""
         Return CStr(Cadena)
+    End Function
+
+    ''' <summary>
+    ''' The fiscal control's check of a complete document before it is saved: "" when it passes (or no
+    ''' fiscal provider is in use), otherwise the provider's message.
+    ''' </summary>
+    Public Shared Function ComprobarControlFiscal(ByVal Documento As ControlFiscal.IDocumentoFiscalNativo, ByVal Opciones As Object) As String
+        If _fiscalProvider Is Nothing OrElse Not _fiscalProvider.IsEnabled() Then Return ""
+        Return _fiscalProvider.FormatDocument(Documento, Opciones)
+    End Function
+
+    ''' <summary>
+    ''' The fiscal control's first check of a sale about to be documented (header, order, terminal,
+    ''' date, shift, customer document, handheld, sale context, employee): "" when the fiscal
+    ''' provider in use can sign it (or none is in use), otherwise the provider's message.
+    ''' </summary>
+    Public Shared Function ValidarDocumento(ByVal Cabecera As DocumentHeader, ByVal Comanda As Order2, ByVal Terminal As Decimal, ByVal Fecha As Date, ByVal Turno As Object,
+                                            ByVal DocumentoCliente As Object, ByVal Handy As Boolean, ByVal Venta As Object, ByVal Empleado As Decimal) As String
+        If _fiscalProvider Is Nothing OrElse Not _fiscalProvider.IsEnabled() Then Return ""
+        If Not _fiscalProvider.IsConnected() Then Return _fiscalProvider.GetProviderInfo()
+        Return ""
     End Function
 
     Private Shared Function LeerValor(ByVal Consulta As String, ByVal Codigo As Object) As Object

@@ -602,7 +602,7 @@ Partial Public Class DocumentoVenta
             pAbono.ActualizarDocumentoAbonado()
 
             Dim sMensajeError As String
-            sMensajeError = AppSettings.ValidarDocumento(Me, Nothing)
+            sMensajeError = AppSettings.ComprobarControlFiscal(Me, Nothing)
             If sMensajeError <> "" Then
                 Return sMensajeError
             End If
@@ -764,7 +764,7 @@ Partial Public Class DocumentoVenta
 
             ' A non-empty message means validation failed. The document has been built in memory
             ' either way.
-            Dim SsMensajeError As String = AppSettings.ValidarDocumento(Me, Nothing)
+            Dim SsMensajeError As String = AppSettings.ComprobarControlFiscal(Me, Nothing)
             If SsMensajeError <> "" Then
                 Return SsMensajeError
             End If

@@ -313,7 +313,7 @@ Partial Public Class InvoiceCommandService
 
         Dim errorMessage As String
 
-        errorMessage = AppSettings.ValidateFiscalDocument(header, order, terminal, workDate, shiftNumber, customerDocument, isTest, Nothing, employee)
+        errorMessage = AppSettings.ValidarDocumento(header, order, terminal, workDate, shiftNumber, customerDocument, isTest, Nothing, employee)
         If errorMessage <> "" Then
             _log.AnyadirMensaje("  Imposible facturar: Error en validación inicial del control fiscal.")
             Return New InvoiceResult(InvoiceResult.ResultCode.Configuracion_Fiscal_No_Valida)

@@ -378,7 +378,7 @@ Partial Public Class OrderEntry
                             Monitor.__n204aba6ed3039360c2304cca(Lin2.Linea, LineasBarra(LineasBarra.Count - 1).LinDestino, Lin)
                         End If
 
-                        AppSettingsHolder.bdqb.bdqc.sct(CurrentOrder.Cabecera.IdWeblink, TpvAlQueTranferir.Cabecera.IdWeblink, Convert.ToInt32(CurrentOrder.Cabecera.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Salon_Barra), Convert.ToInt32(CurrentOrder.Cabecera.Mesa), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Mesa), Convert.ToInt32(Lin2.Linea), LineaWeblinkDestino)
+                        AppSettingsHolder.Instancia.Relay.SaveOrderHeader(CurrentOrder.Cabecera.IdWeblink, TpvAlQueTranferir.Cabecera.IdWeblink, Convert.ToInt32(CurrentOrder.Cabecera.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Salon_Barra), Convert.ToInt32(CurrentOrder.Cabecera.Mesa), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Mesa), Convert.ToInt32(Lin2.Linea), LineaWeblinkDestino)
                         ' The source row is removed only after the destination received it and the
                         ' weblink sync ran.
                         CurrentOrder.mli(Lin2)
@@ -550,7 +550,7 @@ Partial Public Class OrderEntry
 
                 ' The whole-order weblink sync runs once, without line numbers, after all lines
                 ' moved.
-                AppSettingsHolder.bdqb.bdqc.sct(CurrentOrder.Cabecera.IdWeblink, TpvAlQueTranferir.Cabecera.IdWeblink, Convert.ToInt32(CurrentOrder.Cabecera.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Salon_Barra), Convert.ToInt32(CurrentOrder.Cabecera.Mesa), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Mesa))
+                AppSettingsHolder.Instancia.Relay.SaveOrderTotals(CurrentOrder.Cabecera.IdWeblink, TpvAlQueTranferir.Cabecera.IdWeblink, Convert.ToInt32(CurrentOrder.Cabecera.Salon_Barra), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Salon_Barra), Convert.ToInt32(CurrentOrder.Cabecera.Mesa), Convert.ToInt32(TpvAlQueTranferir.Cabecera.Mesa))
 
             End If
 

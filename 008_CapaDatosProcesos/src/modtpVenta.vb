@@ -265,7 +265,7 @@ Partial Public Class DeliveryNoteInvoicer
 
                 ' The recalculation must come before the save. If it fails, nothing is saved for
                 ' this customer and it is skipped.
-                Dim Error_Recalculo As String = AppSettings.vkq(docActu, Nothing)
+                Dim Error_Recalculo As String = AppSettings.ComprobarControlFiscal(docActu, Nothing)
 
                 If Error_Recalculo <> "" Then
                     errores = errores & Error_Recalculo & vbNewLine
@@ -409,7 +409,7 @@ Partial Public Class DeliveryNoteInvoicer
                         Next
                     End If
 
-                    Dim error_calculo As String = AppSettings.vkq(docActu, Nothing)
+                    Dim error_calculo As String = AppSettings.ComprobarControlFiscal(docActu, Nothing)
                     If error_calculo <> "" Then
                         ' Continue For here continues the sub-customer loop, so a failed
                         ' recalculation skips only this sub-customer's invoice. The other
