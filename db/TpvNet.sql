@@ -9604,6 +9604,324 @@ GO
 CREATE TABLE [dbo].[Locales] (
     [Codigo] decimal(5, 0) NOT NULL,
     [Descripcion] varchar(40) NULL,
+    [Numero_Identificacion_Local] decimal(10, 0) NULL,
+    [Identificacion_Local_Jalsavelnda] varchar(255) NULL,
+    [TipoEnvioPerfiles_Sincronizacion] decimal(2, 0) NULL,
     CONSTRAINT [PK_Locales] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Temporadas] (
+    [Codigo] varchar(255) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Fecha_Inicial] datetime NULL,
+    [Fecha_Final] datetime NULL,
+    CONSTRAINT [PK_Temporadas] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Locales_ConfigEnviosSincronizacion] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Codigo_Perfil] decimal(18, 5) NULL,
+    CONSTRAINT [PK_Locales_ConfigEnviosSincronizacion] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Articulos_Borrados] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Fecha] datetime NULL,
+    CONSTRAINT [PK_Articulos_Borrados] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[ArticulosAlter_Borrados] (
+    [Codigo] varchar(255) NOT NULL,
+    [Articulo] decimal(18, 5) NULL,
+    [Fecha] datetime NULL,
+    CONSTRAINT [PK_ArticulosAlter_Borrados] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[ContadorInformes_Dias] (
+    [Terminal] decimal(10, 0) NOT NULL,
+    [Fecha] datetime NOT NULL,
+    [Tipo] decimal(10, 0) NOT NULL,
+    [Numero] decimal(18, 5) NULL,
+    CONSTRAINT [PK_ContadorInformes_Dias] PRIMARY KEY ([Terminal], [Fecha], [Tipo])
+)
+GO
+
+CREATE TABLE [dbo].[Idiomas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [CodigoIdioma_GMV] varchar(255) NULL,
+    [Ruta_Bandera_Idioma] varchar(255) NULL,
+    CONSTRAINT [PK_Idiomas] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Sugerencias] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Sugerencias] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Sugerencias_Articulos] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Articulo] decimal(18, 5) NULL,
+    CONSTRAINT [PK_Sugerencias_Articulos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[TipoEmpleado] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_TipoEmpleado] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[FichaSalud_Cabecera] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_FichaSalud_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[FichaSalud_Preguntas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Pregunta] varchar(255) NULL,
+    CONSTRAINT [PK_FichaSalud_Preguntas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Bonos_Cabecera] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Bonos_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Bonos_Lineas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Articulo] decimal(18, 5) NULL,
+    [Unidades] decimal(18, 5) NULL,
+    CONSTRAINT [PK_Bonos_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Marcas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Marcas] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Tipos_Articulos] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Tipos_Articulos] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Tipos_Clientes] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Tipos_Clientes] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Tipos_Remesas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Tipos_Remesas] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[SII_ConfigSeries] (
+    [Perfil] decimal(10, 0) NOT NULL,
+    [Serie] varchar(255) NOT NULL,
+    [Regimen] decimal(18, 5) NULL,
+    CONSTRAINT [PK_SII_ConfigSeries] PRIMARY KEY ([Perfil], [Serie])
+)
+GO
+
+CREATE TABLE [dbo].[SII_ConfigTerminales] (
+    [Perfil] decimal(10, 0) NOT NULL,
+    [Terminal] decimal(10, 0) NOT NULL,
+    [Regimen] decimal(18, 5) NULL,
+    CONSTRAINT [PK_SII_ConfigTerminales] PRIMARY KEY ([Perfil], [Terminal])
+)
+GO
+
+CREATE TABLE [dbo].[SII_ConfigMediosCobroEfectivo] (
+    [Perfil] decimal(10, 0) NOT NULL,
+    [MC_Efectivo] decimal(10, 0) NOT NULL,
+    CONSTRAINT [PK_SII_ConfigMediosCobroEfectivo] PRIMARY KEY ([Perfil], [MC_Efectivo])
+)
+GO
+
+CREATE TABLE [dbo].[SII_ConfigFP_Efectivo] (
+    [Perfil] decimal(10, 0) NOT NULL,
+    [FP_Efectivo] decimal(10, 0) NOT NULL,
+    CONSTRAINT [PK_SII_ConfigFP_Efectivo] PRIMARY KEY ([Perfil], [FP_Efectivo])
+)
+GO
+
+CREATE TABLE [dbo].[BotoneraTPV_TeclasProgramadas_Cabecera] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Texto1] varchar(255) NULL,
+    [Texto2] varchar(255) NULL,
+    CONSTRAINT [PK_BotoneraTPV_TeclasProgramadas_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Alergias_Lineas_Idiomas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Codigo_Idioma] decimal(18, 5) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Alergias_Lineas_Idiomas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Comentarios_Lineas_Idiomas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Codigo_Idioma] decimal(18, 5) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Comentarios_Lineas_Idiomas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[GrupoComentarios_Lineas_Idiomas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Codigo_Idioma] decimal(18, 5) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_GrupoComentarios_Lineas_Idiomas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[CFCoreChainingTaxEvent] (
+    [ID] int NOT NULL,
+    [InstallationID] varchar(255) NULL,
+    [SellerNIF] varchar(255) NULL,
+    [PreviousEventDate] datetime NULL,
+    [PreviousEventHash] varchar(255) NULL,
+    CONSTRAINT [PK_CFCoreChainingTaxEvent] PRIMARY KEY ([ID])
+)
+GO
+
+CREATE TABLE [dbo].[DepartamentosAsociados] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Departamento] decimal(18, 5) NULL,
+    CONSTRAINT [PK_DepartamentosAsociados] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[MaxiPantalla_Cabecera] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Ancho] decimal(18, 5) NULL,
+    [Tipo_Visualizacion] decimal(18, 5) NULL,
+    CONSTRAINT [PK_MaxiPantalla_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_FastFood_Cabecera] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Perfil_FastFood_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[PerfilesDeComentarios] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_PerfilesDeComentarios] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[PerfilesGrupoComentarios] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Grupo] decimal(18, 5) NULL,
+    CONSTRAINT [PK_PerfilesGrupoComentarios] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Plantilla_TyC_Lineas_Dimension1] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Plantilla_TyC_Lineas_Dimension1] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Plantilla_TyC_Lineas_Dimension2] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Plantilla_TyC_Lineas_Dimension2] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Plantilla_TyC_Lineas_Dimension3] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Plantilla_TyC_Lineas_Dimension3] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[PreciosProgramados_Cabecera] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Fecha] datetime NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_PreciosProgramados_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Fabricacion_Lineas] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Cod_Articulo] decimal(18, 5) NULL,
+    [Descripcion] varchar(255) NULL,
+    [Uds] decimal(18, 5) NULL,
+    CONSTRAINT [PK_Fabricacion_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Plantillas_PedAlba_Cabecera] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Nombre] varchar(255) NULL,
+    [Cod_Proveedor] decimal(18, 5) NULL,
+    CONSTRAINT [PK_Plantillas_PedAlba_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[ControlFiscal_ResultadoFirma] (
+    [Serie] varchar(255) NOT NULL,
+    [Numero] varchar(255) NOT NULL,
+    [Fecha] datetime NULL,
+    [Serializacion] varchar(255) NULL,
+    [EstadoFactura] int NULL,
+    [NIF] varchar(255) NULL,
+    CONSTRAINT [PK_ControlFiscal_ResultadoFirma] PRIMARY KEY ([Serie], [Numero])
+)
+GO
+
+CREATE TABLE [dbo].[Tratamientos] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [AplicarDtoGeneralDelArticulo] bit NULL,
+    CONSTRAINT [PK_Tratamientos] PRIMARY KEY ([Codigo])
 )
 GO

@@ -13,6 +13,7 @@ Partial Public Class DsBotoneraTPV
     Private tableBotoneraTPV_Cabecera As BotoneraTPV_CabeceraDataTable
 
     Private tableBotoneraTPV_TeclasProgramadas_Lineas As BotoneraTPV_TeclasProgramadas_LineasDataTable
+    Private tableBotoneraTPV_TeclasProgramadas_Cabecera As BotoneraTPV_TeclasProgramadas_CabeceraDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -44,6 +45,14 @@ Partial Public Class DsBotoneraTPV
     Public ReadOnly Property BotoneraTPV_TeclasProgramadas_Lineas() As BotoneraTPV_TeclasProgramadas_LineasDataTable
         Get
             Return Me.tableBotoneraTPV_TeclasProgramadas_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property BotoneraTPV_TeclasProgramadas_Cabecera() As BotoneraTPV_TeclasProgramadas_CabeceraDataTable
+        Get
+            Return Me.tableBotoneraTPV_TeclasProgramadas_Cabecera
         End Get
     End Property
 
@@ -104,6 +113,12 @@ Partial Public Class DsBotoneraTPV
                 Me.tableBotoneraTPV_TeclasProgramadas_Lineas.InitVars
             End If
         End If
+        Me.tableBotoneraTPV_TeclasProgramadas_Cabecera = CType(MyBase.Tables("BotoneraTPV_TeclasProgramadas_Cabecera"),BotoneraTPV_TeclasProgramadas_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableBotoneraTPV_TeclasProgramadas_Cabecera) Is Nothing) Then
+                Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -118,6 +133,8 @@ Partial Public Class DsBotoneraTPV
         MyBase.Tables.Add(Me.tableBotoneraTPV_Cabecera)
         Me.tableBotoneraTPV_TeclasProgramadas_Lineas = New BotoneraTPV_TeclasProgramadas_LineasDataTable()
         MyBase.Tables.Add(Me.tableBotoneraTPV_TeclasProgramadas_Lineas)
+        Me.tableBotoneraTPV_TeclasProgramadas_Cabecera = New BotoneraTPV_TeclasProgramadas_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -1101,4 +1118,284 @@ Partial Public Class DsBotoneraTPV
             End Get
         End Property
     End Class
+    Public Delegate Sub BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEvent)
+
+    Partial Public Class BotoneraTPV_TeclasProgramadas_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of BotoneraTPV_TeclasProgramadas_CabeceraRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+        Private columnTexto1 As Global.System.Data.DataColumn
+        Private columnTexto2 As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "BotoneraTPV_TeclasProgramadas_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property Texto1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTexto1
+            End Get
+        End Property
+
+        Public ReadOnly Property Texto2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTexto2
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As BotoneraTPV_TeclasProgramadas_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),BotoneraTPV_TeclasProgramadas_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event BotoneraTPV_TeclasProgramadas_CabeceraRowChanging As BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEventHandler
+
+        Public Event BotoneraTPV_TeclasProgramadas_CabeceraRowChanged As BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEventHandler
+
+        Public Event BotoneraTPV_TeclasProgramadas_CabeceraRowDeleting As BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEventHandler
+
+        Public Event BotoneraTPV_TeclasProgramadas_CabeceraRowDeleted As BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddBotoneraTPV_TeclasProgramadas_CabeceraRow(ByVal row As BotoneraTPV_TeclasProgramadas_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddBotoneraTPV_TeclasProgramadas_CabeceraRow(ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal Texto1 As String, ByVal Texto2 As String) As BotoneraTPV_TeclasProgramadas_CabeceraRow
+            Dim rowBotoneraTPV_TeclasProgramadas_CabeceraRow As BotoneraTPV_TeclasProgramadas_CabeceraRow = CType(Me.NewRow,BotoneraTPV_TeclasProgramadas_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion, Texto1, Texto2}
+            rowBotoneraTPV_TeclasProgramadas_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowBotoneraTPV_TeclasProgramadas_CabeceraRow)
+            Return rowBotoneraTPV_TeclasProgramadas_CabeceraRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As BotoneraTPV_TeclasProgramadas_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),BotoneraTPV_TeclasProgramadas_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As BotoneraTPV_TeclasProgramadas_CabeceraDataTable = CType(MyBase.Clone,BotoneraTPV_TeclasProgramadas_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New BotoneraTPV_TeclasProgramadas_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnTexto1 = MyBase.Columns("Texto1")
+            Me.columnTexto2 = MyBase.Columns("Texto2")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnTexto1 = New Global.System.Data.DataColumn("Texto1", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTexto1)
+            Me.columnTexto2 = New Global.System.Data.DataColumn("Texto2", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTexto2)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewBotoneraTPV_TeclasProgramadas_CabeceraRow() As BotoneraTPV_TeclasProgramadas_CabeceraRow
+            Return CType(Me.NewRow,BotoneraTPV_TeclasProgramadas_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New BotoneraTPV_TeclasProgramadas_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(BotoneraTPV_TeclasProgramadas_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent BotoneraTPV_TeclasProgramadas_CabeceraRowChanged(Me, New BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEvent(CType(e.Row,BotoneraTPV_TeclasProgramadas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent BotoneraTPV_TeclasProgramadas_CabeceraRowChanging(Me, New BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEvent(CType(e.Row,BotoneraTPV_TeclasProgramadas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent BotoneraTPV_TeclasProgramadas_CabeceraRowDeleted(Me, New BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEvent(CType(e.Row,BotoneraTPV_TeclasProgramadas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent BotoneraTPV_TeclasProgramadas_CabeceraRowDeleting(Me, New BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEvent(CType(e.Row,BotoneraTPV_TeclasProgramadas_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveBotoneraTPV_TeclasProgramadas_CabeceraRow(ByVal row As BotoneraTPV_TeclasProgramadas_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class BotoneraTPV_TeclasProgramadas_CabeceraRow
+        Inherits Global.System.Data.DataRow
+        Private tableBotoneraTPV_TeclasProgramadas_Cabecera As BotoneraTPV_TeclasProgramadas_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableBotoneraTPV_TeclasProgramadas_Cabecera = CType(Me.Table,BotoneraTPV_TeclasProgramadas_CabeceraDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'BotoneraTPV_TeclasProgramadas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'BotoneraTPV_TeclasProgramadas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Texto1() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.Texto1Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Texto1' in table 'BotoneraTPV_TeclasProgramadas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.Texto1Column) = value
+            End Set
+        End Property
+
+        Public Function IsTexto1Null() As Boolean
+            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.Texto1Column)
+        End Function
+
+        Public Sub SetTexto1Null()
+            Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.Texto1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Texto2() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.Texto2Column),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Texto2' in table 'BotoneraTPV_TeclasProgramadas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.Texto2Column) = value
+            End Set
+        End Property
+
+        Public Function IsTexto2Null() As Boolean
+            Return Me.IsNull(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.Texto2Column)
+        End Function
+
+        Public Sub SetTexto2Null()
+            Me(Me.tableBotoneraTPV_TeclasProgramadas_Cabecera.Texto2Column) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class BotoneraTPV_TeclasProgramadas_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As BotoneraTPV_TeclasProgramadas_CabeceraRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As BotoneraTPV_TeclasProgramadas_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As BotoneraTPV_TeclasProgramadas_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

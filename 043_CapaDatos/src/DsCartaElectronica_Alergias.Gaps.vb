@@ -9,6 +9,7 @@ Partial Public Class DsCartaElectronica_Alergias
     Inherits Global.System.Data.DataSet
 
     Private tableCartaElectronica_Alergias As CartaElectronica_AlergiasDataTable
+    Private tableAlergias_Lineas_Idiomas As Alergias_Lineas_IdiomasDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +27,14 @@ Partial Public Class DsCartaElectronica_Alergias
     Public ReadOnly Property CartaElectronica_Alergias() As CartaElectronica_AlergiasDataTable
         Get
             Return Me.tableCartaElectronica_Alergias
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Alergias_Lineas_Idiomas() As Alergias_Lineas_IdiomasDataTable
+        Get
+            Return Me.tableAlergias_Lineas_Idiomas
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsCartaElectronica_Alergias
                 Me.tableCartaElectronica_Alergias.InitVars
             End If
         End If
+        Me.tableAlergias_Lineas_Idiomas = CType(MyBase.Tables("Alergias_Lineas_Idiomas"),Alergias_Lineas_IdiomasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAlergias_Lineas_Idiomas) Is Nothing) Then
+                Me.tableAlergias_Lineas_Idiomas.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsCartaElectronica_Alergias
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableCartaElectronica_Alergias = New CartaElectronica_AlergiasDataTable()
         MyBase.Tables.Add(Me.tableCartaElectronica_Alergias)
+        Me.tableAlergias_Lineas_Idiomas = New Alergias_Lineas_IdiomasDataTable()
+        MyBase.Tables.Add(Me.tableAlergias_Lineas_Idiomas)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -393,4 +410,285 @@ Partial Public Class DsCartaElectronica_Alergias
             End Get
         End Property
     End Class
+    Public Delegate Sub Alergias_Lineas_IdiomasRowChangeEventHandler(ByVal sender As Object, ByVal e As Alergias_Lineas_IdiomasRowChangeEvent)
+
+    Partial Public Class Alergias_Lineas_IdiomasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Alergias_Lineas_IdiomasRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnCodigo_Idioma As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Alergias_Lineas_Idiomas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_IdiomaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Idioma
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Alergias_Lineas_IdiomasRow
+            Get
+                Return CType(Me.Rows(index),Alergias_Lineas_IdiomasRow)
+            End Get
+        End Property
+
+        Public Event Alergias_Lineas_IdiomasRowChanging As Alergias_Lineas_IdiomasRowChangeEventHandler
+
+        Public Event Alergias_Lineas_IdiomasRowChanged As Alergias_Lineas_IdiomasRowChangeEventHandler
+
+        Public Event Alergias_Lineas_IdiomasRowDeleting As Alergias_Lineas_IdiomasRowChangeEventHandler
+
+        Public Event Alergias_Lineas_IdiomasRowDeleted As Alergias_Lineas_IdiomasRowChangeEventHandler
+
+        Public Overloads Sub AddAlergias_Lineas_IdiomasRow(ByVal row As Alergias_Lineas_IdiomasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddAlergias_Lineas_IdiomasRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Codigo_Idioma As Decimal, ByVal Descripcion As String) As Alergias_Lineas_IdiomasRow
+            Dim rowAlergias_Lineas_IdiomasRow As Alergias_Lineas_IdiomasRow = CType(Me.NewRow,Alergias_Lineas_IdiomasRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Codigo_Idioma, Descripcion}
+            rowAlergias_Lineas_IdiomasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowAlergias_Lineas_IdiomasRow)
+            Return rowAlergias_Lineas_IdiomasRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As Alergias_Lineas_IdiomasRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),Alergias_Lineas_IdiomasRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Alergias_Lineas_IdiomasDataTable = CType(MyBase.Clone,Alergias_Lineas_IdiomasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Alergias_Lineas_IdiomasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnCodigo_Idioma = MyBase.Columns("Codigo_Idioma")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnCodigo_Idioma = New Global.System.Data.DataColumn("Codigo_Idioma", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Idioma)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewAlergias_Lineas_IdiomasRow() As Alergias_Lineas_IdiomasRow
+            Return CType(Me.NewRow,Alergias_Lineas_IdiomasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Alergias_Lineas_IdiomasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Alergias_Lineas_IdiomasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Alergias_Lineas_IdiomasRowChanged(Me, New Alergias_Lineas_IdiomasRowChangeEvent(CType(e.Row,Alergias_Lineas_IdiomasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Alergias_Lineas_IdiomasRowChanging(Me, New Alergias_Lineas_IdiomasRowChangeEvent(CType(e.Row,Alergias_Lineas_IdiomasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Alergias_Lineas_IdiomasRowDeleted(Me, New Alergias_Lineas_IdiomasRowChangeEvent(CType(e.Row,Alergias_Lineas_IdiomasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Alergias_Lineas_IdiomasRowDeleting(Me, New Alergias_Lineas_IdiomasRowChangeEvent(CType(e.Row,Alergias_Lineas_IdiomasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveAlergias_Lineas_IdiomasRow(ByVal row As Alergias_Lineas_IdiomasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Alergias_Lineas_IdiomasRow
+        Inherits Global.System.Data.DataRow
+        Private tableAlergias_Lineas_Idiomas As Alergias_Lineas_IdiomasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableAlergias_Lineas_Idiomas = CType(Me.Table,Alergias_Lineas_IdiomasDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAlergias_Lineas_Idiomas.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Alergias_Lineas_Idiomas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAlergias_Lineas_Idiomas.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableAlergias_Lineas_Idiomas.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableAlergias_Lineas_Idiomas.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAlergias_Lineas_Idiomas.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Alergias_Lineas_Idiomas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAlergias_Lineas_Idiomas.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableAlergias_Lineas_Idiomas.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableAlergias_Lineas_Idiomas.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Codigo_Idioma() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableAlergias_Lineas_Idiomas.Codigo_IdiomaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Idioma' in table 'Alergias_Lineas_Idiomas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAlergias_Lineas_Idiomas.Codigo_IdiomaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_IdiomaNull() As Boolean
+            Return Me.IsNull(Me.tableAlergias_Lineas_Idiomas.Codigo_IdiomaColumn)
+        End Function
+
+        Public Sub SetCodigo_IdiomaNull()
+            Me(Me.tableAlergias_Lineas_Idiomas.Codigo_IdiomaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableAlergias_Lineas_Idiomas.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Alergias_Lineas_Idiomas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableAlergias_Lineas_Idiomas.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableAlergias_Lineas_Idiomas.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableAlergias_Lineas_Idiomas.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Alergias_Lineas_IdiomasRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Alergias_Lineas_IdiomasRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Alergias_Lineas_IdiomasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Alergias_Lineas_IdiomasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

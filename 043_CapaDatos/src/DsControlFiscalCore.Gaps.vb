@@ -13,6 +13,7 @@ Partial Public Class DsControlFiscalCore
     Private tableCFCoreTaxEventRegistry As CFCoreTaxEventRegistryDataTable
 
     Private tableCFCoreTaxRegistry As CFCoreTaxRegistryDataTable
+    Private tableCFCoreChainingTaxEvent As CFCoreChainingTaxEventDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -44,6 +45,14 @@ Partial Public Class DsControlFiscalCore
     Public ReadOnly Property CFCoreTaxRegistry() As CFCoreTaxRegistryDataTable
         Get
             Return Me.tableCFCoreTaxRegistry
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property CFCoreChainingTaxEvent() As CFCoreChainingTaxEventDataTable
+        Get
+            Return Me.tableCFCoreChainingTaxEvent
         End Get
     End Property
 
@@ -104,6 +113,12 @@ Partial Public Class DsControlFiscalCore
                 Me.tableCFCoreTaxRegistry.InitVars
             End If
         End If
+        Me.tableCFCoreChainingTaxEvent = CType(MyBase.Tables("CFCoreChainingTaxEvent"),CFCoreChainingTaxEventDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCFCoreChainingTaxEvent) Is Nothing) Then
+                Me.tableCFCoreChainingTaxEvent.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -118,6 +133,8 @@ Partial Public Class DsControlFiscalCore
         MyBase.Tables.Add(Me.tableCFCoreTaxEventRegistry)
         Me.tableCFCoreTaxRegistry = New CFCoreTaxRegistryDataTable()
         MyBase.Tables.Add(Me.tableCFCoreTaxRegistry)
+        Me.tableCFCoreChainingTaxEvent = New CFCoreChainingTaxEventDataTable()
+        MyBase.Tables.Add(Me.tableCFCoreChainingTaxEvent)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -1527,4 +1544,315 @@ Partial Public Class DsControlFiscalCore
             End Get
         End Property
     End Class
+    Public Delegate Sub CFCoreChainingTaxEventRowChangeEventHandler(ByVal sender As Object, ByVal e As CFCoreChainingTaxEventRowChangeEvent)
+
+    Partial Public Class CFCoreChainingTaxEventDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CFCoreChainingTaxEventRow)
+        Private columnID As Global.System.Data.DataColumn
+        Private columnInstallationID As Global.System.Data.DataColumn
+        Private columnSellerNIF As Global.System.Data.DataColumn
+        Private columnPreviousEventDate As Global.System.Data.DataColumn
+        Private columnPreviousEventHash As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CFCoreChainingTaxEvent"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property IDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnID
+            End Get
+        End Property
+
+        Public ReadOnly Property InstallationIDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnInstallationID
+            End Get
+        End Property
+
+        Public ReadOnly Property SellerNIFColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSellerNIF
+            End Get
+        End Property
+
+        Public ReadOnly Property PreviousEventDateColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreviousEventDate
+            End Get
+        End Property
+
+        Public ReadOnly Property PreviousEventHashColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPreviousEventHash
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CFCoreChainingTaxEventRow
+            Get
+                Return CType(Me.Rows(index),CFCoreChainingTaxEventRow)
+            End Get
+        End Property
+
+        Public Event CFCoreChainingTaxEventRowChanging As CFCoreChainingTaxEventRowChangeEventHandler
+
+        Public Event CFCoreChainingTaxEventRowChanged As CFCoreChainingTaxEventRowChangeEventHandler
+
+        Public Event CFCoreChainingTaxEventRowDeleting As CFCoreChainingTaxEventRowChangeEventHandler
+
+        Public Event CFCoreChainingTaxEventRowDeleted As CFCoreChainingTaxEventRowChangeEventHandler
+
+        Public Overloads Sub AddCFCoreChainingTaxEventRow(ByVal row As CFCoreChainingTaxEventRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddCFCoreChainingTaxEventRow(ByVal ID As Integer, ByVal InstallationID As String, ByVal SellerNIF As String, ByVal PreviousEventDate As Date, ByVal PreviousEventHash As String) As CFCoreChainingTaxEventRow
+            Dim rowCFCoreChainingTaxEventRow As CFCoreChainingTaxEventRow = CType(Me.NewRow,CFCoreChainingTaxEventRow)
+            Dim columnValuesArray() As Object = New Object() {ID, InstallationID, SellerNIF, PreviousEventDate, PreviousEventHash}
+            rowCFCoreChainingTaxEventRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCFCoreChainingTaxEventRow)
+            Return rowCFCoreChainingTaxEventRow
+        End Function
+
+        Public Function FindByID(ByVal ID As Integer) As CFCoreChainingTaxEventRow
+            Return CType(Me.Rows.Find(New Object() {ID}),CFCoreChainingTaxEventRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As CFCoreChainingTaxEventDataTable = CType(MyBase.Clone,CFCoreChainingTaxEventDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CFCoreChainingTaxEventDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnInstallationID = MyBase.Columns("InstallationID")
+            Me.columnSellerNIF = MyBase.Columns("SellerNIF")
+            Me.columnPreviousEventDate = MyBase.Columns("PreviousEventDate")
+            Me.columnPreviousEventHash = MyBase.Columns("PreviousEventHash")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnInstallationID = New Global.System.Data.DataColumn("InstallationID", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnInstallationID)
+            Me.columnSellerNIF = New Global.System.Data.DataColumn("SellerNIF", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSellerNIF)
+            Me.columnPreviousEventDate = New Global.System.Data.DataColumn("PreviousEventDate", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreviousEventDate)
+            Me.columnPreviousEventHash = New Global.System.Data.DataColumn("PreviousEventHash", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPreviousEventHash)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AllowDBNull = false
+        End Sub
+
+        Public Function NewCFCoreChainingTaxEventRow() As CFCoreChainingTaxEventRow
+            Return CType(Me.NewRow,CFCoreChainingTaxEventRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CFCoreChainingTaxEventRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CFCoreChainingTaxEventRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent CFCoreChainingTaxEventRowChanged(Me, New CFCoreChainingTaxEventRowChangeEvent(CType(e.Row,CFCoreChainingTaxEventRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent CFCoreChainingTaxEventRowChanging(Me, New CFCoreChainingTaxEventRowChangeEvent(CType(e.Row,CFCoreChainingTaxEventRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent CFCoreChainingTaxEventRowDeleted(Me, New CFCoreChainingTaxEventRowChangeEvent(CType(e.Row,CFCoreChainingTaxEventRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent CFCoreChainingTaxEventRowDeleting(Me, New CFCoreChainingTaxEventRowChangeEvent(CType(e.Row,CFCoreChainingTaxEventRow), e.Action))
+        End Sub
+
+        Public Sub RemoveCFCoreChainingTaxEventRow(ByVal row As CFCoreChainingTaxEventRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class CFCoreChainingTaxEventRow
+        Inherits Global.System.Data.DataRow
+        Private tableCFCoreChainingTaxEvent As CFCoreChainingTaxEventDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableCFCoreChainingTaxEvent = CType(Me.Table,CFCoreChainingTaxEventDataTable)
+        End Sub
+
+        Public Property ID() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableCFCoreChainingTaxEvent.IDColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ID' in table 'CFCoreChainingTaxEvent' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCFCoreChainingTaxEvent.IDColumn) = value
+            End Set
+        End Property
+
+        Public Function IsIDNull() As Boolean
+            Return Me.IsNull(Me.tableCFCoreChainingTaxEvent.IDColumn)
+        End Function
+
+        Public Sub SetIDNull()
+            Me(Me.tableCFCoreChainingTaxEvent.IDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property InstallationID() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCFCoreChainingTaxEvent.InstallationIDColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'InstallationID' in table 'CFCoreChainingTaxEvent' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCFCoreChainingTaxEvent.InstallationIDColumn) = value
+            End Set
+        End Property
+
+        Public Function IsInstallationIDNull() As Boolean
+            Return Me.IsNull(Me.tableCFCoreChainingTaxEvent.InstallationIDColumn)
+        End Function
+
+        Public Sub SetInstallationIDNull()
+            Me(Me.tableCFCoreChainingTaxEvent.InstallationIDColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property SellerNIF() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCFCoreChainingTaxEvent.SellerNIFColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SellerNIF' in table 'CFCoreChainingTaxEvent' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCFCoreChainingTaxEvent.SellerNIFColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSellerNIFNull() As Boolean
+            Return Me.IsNull(Me.tableCFCoreChainingTaxEvent.SellerNIFColumn)
+        End Function
+
+        Public Sub SetSellerNIFNull()
+            Me(Me.tableCFCoreChainingTaxEvent.SellerNIFColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property PreviousEventDate() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableCFCoreChainingTaxEvent.PreviousEventDateColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PreviousEventDate' in table 'CFCoreChainingTaxEvent' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCFCoreChainingTaxEvent.PreviousEventDateColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPreviousEventDateNull() As Boolean
+            Return Me.IsNull(Me.tableCFCoreChainingTaxEvent.PreviousEventDateColumn)
+        End Function
+
+        Public Sub SetPreviousEventDateNull()
+            Me(Me.tableCFCoreChainingTaxEvent.PreviousEventDateColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property PreviousEventHash() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCFCoreChainingTaxEvent.PreviousEventHashColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PreviousEventHash' in table 'CFCoreChainingTaxEvent' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCFCoreChainingTaxEvent.PreviousEventHashColumn) = value
+            End Set
+        End Property
+
+        Public Function IsPreviousEventHashNull() As Boolean
+            Return Me.IsNull(Me.tableCFCoreChainingTaxEvent.PreviousEventHashColumn)
+        End Function
+
+        Public Sub SetPreviousEventHashNull()
+            Me(Me.tableCFCoreChainingTaxEvent.PreviousEventHashColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class CFCoreChainingTaxEventRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As CFCoreChainingTaxEventRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As CFCoreChainingTaxEventRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As CFCoreChainingTaxEventRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

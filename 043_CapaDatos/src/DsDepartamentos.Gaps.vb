@@ -11,6 +11,7 @@ Partial Public Class DsDepartamentos
     Private tableDepartamentos As DepartamentosDataTable
 
     Private tableDepartamentos_Idiomas_Vending As Departamentos_Idiomas_VendingDataTable
+    Private tableDepartamentosAsociados As DepartamentosAsociadosDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -35,6 +36,14 @@ Partial Public Class DsDepartamentos
     Public ReadOnly Property Departamentos_Idiomas_Vending() As Departamentos_Idiomas_VendingDataTable
         Get
             Return Me.tableDepartamentos_Idiomas_Vending
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property DepartamentosAsociados() As DepartamentosAsociadosDataTable
+        Get
+            Return Me.tableDepartamentosAsociados
         End Get
     End Property
 
@@ -89,6 +98,12 @@ Partial Public Class DsDepartamentos
                 Me.tableDepartamentos_Idiomas_Vending.InitVars
             End If
         End If
+        Me.tableDepartamentosAsociados = CType(MyBase.Tables("DepartamentosAsociados"),DepartamentosAsociadosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDepartamentosAsociados) Is Nothing) Then
+                Me.tableDepartamentosAsociados.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -101,6 +116,8 @@ Partial Public Class DsDepartamentos
         MyBase.Tables.Add(Me.tableDepartamentos)
         Me.tableDepartamentos_Idiomas_Vending = New Departamentos_Idiomas_VendingDataTable()
         MyBase.Tables.Add(Me.tableDepartamentos_Idiomas_Vending)
+        Me.tableDepartamentosAsociados = New DepartamentosAsociadosDataTable()
+        MyBase.Tables.Add(Me.tableDepartamentosAsociados)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -1395,4 +1412,254 @@ Partial Public Class DsDepartamentos
             End Get
         End Property
     End Class
+    Public Delegate Sub DepartamentosAsociadosRowChangeEventHandler(ByVal sender As Object, ByVal e As DepartamentosAsociadosRowChangeEvent)
+
+    Partial Public Class DepartamentosAsociadosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DepartamentosAsociadosRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnDepartamento As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DepartamentosAsociados"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property DepartamentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDepartamento
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As DepartamentosAsociadosRow
+            Get
+                Return CType(Me.Rows(index),DepartamentosAsociadosRow)
+            End Get
+        End Property
+
+        Public Event DepartamentosAsociadosRowChanging As DepartamentosAsociadosRowChangeEventHandler
+
+        Public Event DepartamentosAsociadosRowChanged As DepartamentosAsociadosRowChangeEventHandler
+
+        Public Event DepartamentosAsociadosRowDeleting As DepartamentosAsociadosRowChangeEventHandler
+
+        Public Event DepartamentosAsociadosRowDeleted As DepartamentosAsociadosRowChangeEventHandler
+
+        Public Overloads Sub AddDepartamentosAsociadosRow(ByVal row As DepartamentosAsociadosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddDepartamentosAsociadosRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Departamento As Decimal) As DepartamentosAsociadosRow
+            Dim rowDepartamentosAsociadosRow As DepartamentosAsociadosRow = CType(Me.NewRow,DepartamentosAsociadosRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Departamento}
+            rowDepartamentosAsociadosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDepartamentosAsociadosRow)
+            Return rowDepartamentosAsociadosRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As DepartamentosAsociadosRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),DepartamentosAsociadosRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DepartamentosAsociadosDataTable = CType(MyBase.Clone,DepartamentosAsociadosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DepartamentosAsociadosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnDepartamento = MyBase.Columns("Departamento")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnDepartamento = New Global.System.Data.DataColumn("Departamento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDepartamento)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewDepartamentosAsociadosRow() As DepartamentosAsociadosRow
+            Return CType(Me.NewRow,DepartamentosAsociadosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DepartamentosAsociadosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DepartamentosAsociadosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent DepartamentosAsociadosRowChanged(Me, New DepartamentosAsociadosRowChangeEvent(CType(e.Row,DepartamentosAsociadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent DepartamentosAsociadosRowChanging(Me, New DepartamentosAsociadosRowChangeEvent(CType(e.Row,DepartamentosAsociadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent DepartamentosAsociadosRowDeleted(Me, New DepartamentosAsociadosRowChangeEvent(CType(e.Row,DepartamentosAsociadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent DepartamentosAsociadosRowDeleting(Me, New DepartamentosAsociadosRowChangeEvent(CType(e.Row,DepartamentosAsociadosRow), e.Action))
+        End Sub
+
+        Public Sub RemoveDepartamentosAsociadosRow(ByVal row As DepartamentosAsociadosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class DepartamentosAsociadosRow
+        Inherits Global.System.Data.DataRow
+        Private tableDepartamentosAsociados As DepartamentosAsociadosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDepartamentosAsociados = CType(Me.Table,DepartamentosAsociadosDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDepartamentosAsociados.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'DepartamentosAsociados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDepartamentosAsociados.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableDepartamentosAsociados.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableDepartamentosAsociados.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDepartamentosAsociados.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'DepartamentosAsociados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDepartamentosAsociados.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableDepartamentosAsociados.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableDepartamentosAsociados.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Departamento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDepartamentosAsociados.DepartamentoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Departamento' in table 'DepartamentosAsociados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDepartamentosAsociados.DepartamentoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDepartamentoNull() As Boolean
+            Return Me.IsNull(Me.tableDepartamentosAsociados.DepartamentoColumn)
+        End Function
+
+        Public Sub SetDepartamentoNull()
+            Me(Me.tableDepartamentosAsociados.DepartamentoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class DepartamentosAsociadosRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As DepartamentosAsociadosRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As DepartamentosAsociadosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As DepartamentosAsociadosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

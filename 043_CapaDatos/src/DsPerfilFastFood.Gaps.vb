@@ -9,6 +9,7 @@ Partial Public Class DsPerfilFastFood
     Inherits Global.System.Data.DataSet
 
     Private tablePerfil_FastFood_Lineas As Perfil_FastFood_LineasDataTable
+    Private tablePerfil_FastFood_Cabecera As Perfil_FastFood_CabeceraDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +27,14 @@ Partial Public Class DsPerfilFastFood
     Public ReadOnly Property Perfil_FastFood_Lineas() As Perfil_FastFood_LineasDataTable
         Get
             Return Me.tablePerfil_FastFood_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Perfil_FastFood_Cabecera() As Perfil_FastFood_CabeceraDataTable
+        Get
+            Return Me.tablePerfil_FastFood_Cabecera
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsPerfilFastFood
                 Me.tablePerfil_FastFood_Lineas.InitVars
             End If
         End If
+        Me.tablePerfil_FastFood_Cabecera = CType(MyBase.Tables("Perfil_FastFood_Cabecera"),Perfil_FastFood_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePerfil_FastFood_Cabecera) Is Nothing) Then
+                Me.tablePerfil_FastFood_Cabecera.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsPerfilFastFood
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tablePerfil_FastFood_Lineas = New Perfil_FastFood_LineasDataTable()
         MyBase.Tables.Add(Me.tablePerfil_FastFood_Lineas)
+        Me.tablePerfil_FastFood_Cabecera = New Perfil_FastFood_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tablePerfil_FastFood_Cabecera)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -422,4 +439,222 @@ Partial Public Class DsPerfilFastFood
             End Get
         End Property
     End Class
+    Public Delegate Sub Perfil_FastFood_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Perfil_FastFood_CabeceraRowChangeEvent)
+
+    Partial Public Class Perfil_FastFood_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Perfil_FastFood_CabeceraRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Perfil_FastFood_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Perfil_FastFood_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),Perfil_FastFood_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event Perfil_FastFood_CabeceraRowChanging As Perfil_FastFood_CabeceraRowChangeEventHandler
+
+        Public Event Perfil_FastFood_CabeceraRowChanged As Perfil_FastFood_CabeceraRowChangeEventHandler
+
+        Public Event Perfil_FastFood_CabeceraRowDeleting As Perfil_FastFood_CabeceraRowChangeEventHandler
+
+        Public Event Perfil_FastFood_CabeceraRowDeleted As Perfil_FastFood_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddPerfil_FastFood_CabeceraRow(ByVal row As Perfil_FastFood_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPerfil_FastFood_CabeceraRow(ByVal Codigo As Decimal, ByVal Descripcion As String) As Perfil_FastFood_CabeceraRow
+            Dim rowPerfil_FastFood_CabeceraRow As Perfil_FastFood_CabeceraRow = CType(Me.NewRow,Perfil_FastFood_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion}
+            rowPerfil_FastFood_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPerfil_FastFood_CabeceraRow)
+            Return rowPerfil_FastFood_CabeceraRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As Perfil_FastFood_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),Perfil_FastFood_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Perfil_FastFood_CabeceraDataTable = CType(MyBase.Clone,Perfil_FastFood_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Perfil_FastFood_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewPerfil_FastFood_CabeceraRow() As Perfil_FastFood_CabeceraRow
+            Return CType(Me.NewRow,Perfil_FastFood_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Perfil_FastFood_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Perfil_FastFood_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Perfil_FastFood_CabeceraRowChanged(Me, New Perfil_FastFood_CabeceraRowChangeEvent(CType(e.Row,Perfil_FastFood_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Perfil_FastFood_CabeceraRowChanging(Me, New Perfil_FastFood_CabeceraRowChangeEvent(CType(e.Row,Perfil_FastFood_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Perfil_FastFood_CabeceraRowDeleted(Me, New Perfil_FastFood_CabeceraRowChangeEvent(CType(e.Row,Perfil_FastFood_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Perfil_FastFood_CabeceraRowDeleting(Me, New Perfil_FastFood_CabeceraRowChangeEvent(CType(e.Row,Perfil_FastFood_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemovePerfil_FastFood_CabeceraRow(ByVal row As Perfil_FastFood_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Perfil_FastFood_CabeceraRow
+        Inherits Global.System.Data.DataRow
+        Private tablePerfil_FastFood_Cabecera As Perfil_FastFood_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePerfil_FastFood_Cabecera = CType(Me.Table,Perfil_FastFood_CabeceraDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfil_FastFood_Cabecera.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Perfil_FastFood_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfil_FastFood_Cabecera.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePerfil_FastFood_Cabecera.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePerfil_FastFood_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfil_FastFood_Cabecera.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Perfil_FastFood_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfil_FastFood_Cabecera.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePerfil_FastFood_Cabecera.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tablePerfil_FastFood_Cabecera.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Perfil_FastFood_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Perfil_FastFood_CabeceraRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Perfil_FastFood_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Perfil_FastFood_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

@@ -9,6 +9,8 @@ Partial Public Class DsPerfilesComentarios
     Inherits Global.System.Data.DataSet
 
     Private tablePerfilesDesgloseComentarios As PerfilesDesgloseComentariosDataTable
+    Private tablePerfilesDeComentarios As PerfilesDeComentariosDataTable
+    Private tablePerfilesGrupoComentarios As PerfilesGrupoComentariosDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +28,22 @@ Partial Public Class DsPerfilesComentarios
     Public ReadOnly Property PerfilesDesgloseComentarios() As PerfilesDesgloseComentariosDataTable
         Get
             Return Me.tablePerfilesDesgloseComentarios
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PerfilesDeComentarios() As PerfilesDeComentariosDataTable
+        Get
+            Return Me.tablePerfilesDeComentarios
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PerfilesGrupoComentarios() As PerfilesGrupoComentariosDataTable
+        Get
+            Return Me.tablePerfilesGrupoComentarios
         End Get
     End Property
 
@@ -74,6 +92,18 @@ Partial Public Class DsPerfilesComentarios
                 Me.tablePerfilesDesgloseComentarios.InitVars
             End If
         End If
+        Me.tablePerfilesDeComentarios = CType(MyBase.Tables("PerfilesDeComentarios"),PerfilesDeComentariosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePerfilesDeComentarios) Is Nothing) Then
+                Me.tablePerfilesDeComentarios.InitVars
+            End If
+        End If
+        Me.tablePerfilesGrupoComentarios = CType(MyBase.Tables("PerfilesGrupoComentarios"),PerfilesGrupoComentariosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePerfilesGrupoComentarios) Is Nothing) Then
+                Me.tablePerfilesGrupoComentarios.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +114,10 @@ Partial Public Class DsPerfilesComentarios
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tablePerfilesDesgloseComentarios = New PerfilesDesgloseComentariosDataTable()
         MyBase.Tables.Add(Me.tablePerfilesDesgloseComentarios)
+        Me.tablePerfilesDeComentarios = New PerfilesDeComentariosDataTable()
+        MyBase.Tables.Add(Me.tablePerfilesDeComentarios)
+        Me.tablePerfilesGrupoComentarios = New PerfilesGrupoComentariosDataTable()
+        MyBase.Tables.Add(Me.tablePerfilesGrupoComentarios)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -402,4 +436,472 @@ Partial Public Class DsPerfilesComentarios
             End Get
         End Property
     End Class
+    Public Delegate Sub PerfilesDeComentariosRowChangeEventHandler(ByVal sender As Object, ByVal e As PerfilesDeComentariosRowChangeEvent)
+
+    Partial Public Class PerfilesDeComentariosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PerfilesDeComentariosRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PerfilesDeComentarios"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PerfilesDeComentariosRow
+            Get
+                Return CType(Me.Rows(index),PerfilesDeComentariosRow)
+            End Get
+        End Property
+
+        Public Event PerfilesDeComentariosRowChanging As PerfilesDeComentariosRowChangeEventHandler
+
+        Public Event PerfilesDeComentariosRowChanged As PerfilesDeComentariosRowChangeEventHandler
+
+        Public Event PerfilesDeComentariosRowDeleting As PerfilesDeComentariosRowChangeEventHandler
+
+        Public Event PerfilesDeComentariosRowDeleted As PerfilesDeComentariosRowChangeEventHandler
+
+        Public Overloads Sub AddPerfilesDeComentariosRow(ByVal row As PerfilesDeComentariosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPerfilesDeComentariosRow(ByVal Codigo As Decimal, ByVal Descripcion As String) As PerfilesDeComentariosRow
+            Dim rowPerfilesDeComentariosRow As PerfilesDeComentariosRow = CType(Me.NewRow,PerfilesDeComentariosRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion}
+            rowPerfilesDeComentariosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPerfilesDeComentariosRow)
+            Return rowPerfilesDeComentariosRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As PerfilesDeComentariosRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),PerfilesDeComentariosRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PerfilesDeComentariosDataTable = CType(MyBase.Clone,PerfilesDeComentariosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PerfilesDeComentariosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewPerfilesDeComentariosRow() As PerfilesDeComentariosRow
+            Return CType(Me.NewRow,PerfilesDeComentariosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PerfilesDeComentariosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PerfilesDeComentariosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent PerfilesDeComentariosRowChanged(Me, New PerfilesDeComentariosRowChangeEvent(CType(e.Row,PerfilesDeComentariosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent PerfilesDeComentariosRowChanging(Me, New PerfilesDeComentariosRowChangeEvent(CType(e.Row,PerfilesDeComentariosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent PerfilesDeComentariosRowDeleted(Me, New PerfilesDeComentariosRowChangeEvent(CType(e.Row,PerfilesDeComentariosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent PerfilesDeComentariosRowDeleting(Me, New PerfilesDeComentariosRowChangeEvent(CType(e.Row,PerfilesDeComentariosRow), e.Action))
+        End Sub
+
+        Public Sub RemovePerfilesDeComentariosRow(ByVal row As PerfilesDeComentariosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class PerfilesDeComentariosRow
+        Inherits Global.System.Data.DataRow
+        Private tablePerfilesDeComentarios As PerfilesDeComentariosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePerfilesDeComentarios = CType(Me.Table,PerfilesDeComentariosDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfilesDeComentarios.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'PerfilesDeComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfilesDeComentarios.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePerfilesDeComentarios.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePerfilesDeComentarios.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfilesDeComentarios.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'PerfilesDeComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfilesDeComentarios.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePerfilesDeComentarios.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tablePerfilesDeComentarios.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class PerfilesDeComentariosRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As PerfilesDeComentariosRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As PerfilesDeComentariosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As PerfilesDeComentariosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub PerfilesGrupoComentariosRowChangeEventHandler(ByVal sender As Object, ByVal e As PerfilesGrupoComentariosRowChangeEvent)
+
+    Partial Public Class PerfilesGrupoComentariosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PerfilesGrupoComentariosRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnGrupo As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PerfilesGrupoComentarios"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property GrupoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnGrupo
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PerfilesGrupoComentariosRow
+            Get
+                Return CType(Me.Rows(index),PerfilesGrupoComentariosRow)
+            End Get
+        End Property
+
+        Public Event PerfilesGrupoComentariosRowChanging As PerfilesGrupoComentariosRowChangeEventHandler
+
+        Public Event PerfilesGrupoComentariosRowChanged As PerfilesGrupoComentariosRowChangeEventHandler
+
+        Public Event PerfilesGrupoComentariosRowDeleting As PerfilesGrupoComentariosRowChangeEventHandler
+
+        Public Event PerfilesGrupoComentariosRowDeleted As PerfilesGrupoComentariosRowChangeEventHandler
+
+        Public Overloads Sub AddPerfilesGrupoComentariosRow(ByVal row As PerfilesGrupoComentariosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPerfilesGrupoComentariosRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Grupo As Decimal) As PerfilesGrupoComentariosRow
+            Dim rowPerfilesGrupoComentariosRow As PerfilesGrupoComentariosRow = CType(Me.NewRow,PerfilesGrupoComentariosRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Grupo}
+            rowPerfilesGrupoComentariosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPerfilesGrupoComentariosRow)
+            Return rowPerfilesGrupoComentariosRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As PerfilesGrupoComentariosRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),PerfilesGrupoComentariosRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PerfilesGrupoComentariosDataTable = CType(MyBase.Clone,PerfilesGrupoComentariosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PerfilesGrupoComentariosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnGrupo = MyBase.Columns("Grupo")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnGrupo = New Global.System.Data.DataColumn("Grupo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnGrupo)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewPerfilesGrupoComentariosRow() As PerfilesGrupoComentariosRow
+            Return CType(Me.NewRow,PerfilesGrupoComentariosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PerfilesGrupoComentariosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PerfilesGrupoComentariosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent PerfilesGrupoComentariosRowChanged(Me, New PerfilesGrupoComentariosRowChangeEvent(CType(e.Row,PerfilesGrupoComentariosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent PerfilesGrupoComentariosRowChanging(Me, New PerfilesGrupoComentariosRowChangeEvent(CType(e.Row,PerfilesGrupoComentariosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent PerfilesGrupoComentariosRowDeleted(Me, New PerfilesGrupoComentariosRowChangeEvent(CType(e.Row,PerfilesGrupoComentariosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent PerfilesGrupoComentariosRowDeleting(Me, New PerfilesGrupoComentariosRowChangeEvent(CType(e.Row,PerfilesGrupoComentariosRow), e.Action))
+        End Sub
+
+        Public Sub RemovePerfilesGrupoComentariosRow(ByVal row As PerfilesGrupoComentariosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class PerfilesGrupoComentariosRow
+        Inherits Global.System.Data.DataRow
+        Private tablePerfilesGrupoComentarios As PerfilesGrupoComentariosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePerfilesGrupoComentarios = CType(Me.Table,PerfilesGrupoComentariosDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfilesGrupoComentarios.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'PerfilesGrupoComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfilesGrupoComentarios.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePerfilesGrupoComentarios.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePerfilesGrupoComentarios.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfilesGrupoComentarios.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'PerfilesGrupoComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfilesGrupoComentarios.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tablePerfilesGrupoComentarios.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tablePerfilesGrupoComentarios.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Grupo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfilesGrupoComentarios.GrupoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Grupo' in table 'PerfilesGrupoComentarios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfilesGrupoComentarios.GrupoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsGrupoNull() As Boolean
+            Return Me.IsNull(Me.tablePerfilesGrupoComentarios.GrupoColumn)
+        End Function
+
+        Public Sub SetGrupoNull()
+            Me(Me.tablePerfilesGrupoComentarios.GrupoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class PerfilesGrupoComentariosRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As PerfilesGrupoComentariosRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As PerfilesGrupoComentariosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As PerfilesGrupoComentariosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

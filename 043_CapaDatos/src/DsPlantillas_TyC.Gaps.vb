@@ -9,6 +9,9 @@ Partial Public Class DsPlantillas_TyC
     Inherits Global.System.Data.DataSet
 
     Private tablePlantilla_TyC_Cabecera As Plantilla_TyC_CabeceraDataTable
+    Private tablePlantilla_TyC_Lineas_Dimension1 As Plantilla_TyC_Lineas_Dimension1DataTable
+    Private tablePlantilla_TyC_Lineas_Dimension2 As Plantilla_TyC_Lineas_Dimension2DataTable
+    Private tablePlantilla_TyC_Lineas_Dimension3 As Plantilla_TyC_Lineas_Dimension3DataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +29,30 @@ Partial Public Class DsPlantillas_TyC
     Public ReadOnly Property Plantilla_TyC_Cabecera() As Plantilla_TyC_CabeceraDataTable
         Get
             Return Me.tablePlantilla_TyC_Cabecera
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Plantilla_TyC_Lineas_Dimension1() As Plantilla_TyC_Lineas_Dimension1DataTable
+        Get
+            Return Me.tablePlantilla_TyC_Lineas_Dimension1
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Plantilla_TyC_Lineas_Dimension2() As Plantilla_TyC_Lineas_Dimension2DataTable
+        Get
+            Return Me.tablePlantilla_TyC_Lineas_Dimension2
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Plantilla_TyC_Lineas_Dimension3() As Plantilla_TyC_Lineas_Dimension3DataTable
+        Get
+            Return Me.tablePlantilla_TyC_Lineas_Dimension3
         End Get
     End Property
 
@@ -74,6 +101,24 @@ Partial Public Class DsPlantillas_TyC
                 Me.tablePlantilla_TyC_Cabecera.InitVars
             End If
         End If
+        Me.tablePlantilla_TyC_Lineas_Dimension1 = CType(MyBase.Tables("Plantilla_TyC_Lineas_Dimension1"),Plantilla_TyC_Lineas_Dimension1DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePlantilla_TyC_Lineas_Dimension1) Is Nothing) Then
+                Me.tablePlantilla_TyC_Lineas_Dimension1.InitVars
+            End If
+        End If
+        Me.tablePlantilla_TyC_Lineas_Dimension2 = CType(MyBase.Tables("Plantilla_TyC_Lineas_Dimension2"),Plantilla_TyC_Lineas_Dimension2DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePlantilla_TyC_Lineas_Dimension2) Is Nothing) Then
+                Me.tablePlantilla_TyC_Lineas_Dimension2.InitVars
+            End If
+        End If
+        Me.tablePlantilla_TyC_Lineas_Dimension3 = CType(MyBase.Tables("Plantilla_TyC_Lineas_Dimension3"),Plantilla_TyC_Lineas_Dimension3DataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePlantilla_TyC_Lineas_Dimension3) Is Nothing) Then
+                Me.tablePlantilla_TyC_Lineas_Dimension3.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +129,12 @@ Partial Public Class DsPlantillas_TyC
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tablePlantilla_TyC_Cabecera = New Plantilla_TyC_CabeceraDataTable()
         MyBase.Tables.Add(Me.tablePlantilla_TyC_Cabecera)
+        Me.tablePlantilla_TyC_Lineas_Dimension1 = New Plantilla_TyC_Lineas_Dimension1DataTable()
+        MyBase.Tables.Add(Me.tablePlantilla_TyC_Lineas_Dimension1)
+        Me.tablePlantilla_TyC_Lineas_Dimension2 = New Plantilla_TyC_Lineas_Dimension2DataTable()
+        MyBase.Tables.Add(Me.tablePlantilla_TyC_Lineas_Dimension2)
+        Me.tablePlantilla_TyC_Lineas_Dimension3 = New Plantilla_TyC_Lineas_Dimension3DataTable()
+        MyBase.Tables.Add(Me.tablePlantilla_TyC_Lineas_Dimension3)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -445,4 +496,754 @@ Partial Public Class DsPlantillas_TyC
             End Get
         End Property
     End Class
+    Public Delegate Sub Plantilla_TyC_Lineas_Dimension1RowChangeEventHandler(ByVal sender As Object, ByVal e As Plantilla_TyC_Lineas_Dimension1RowChangeEvent)
+
+    Partial Public Class Plantilla_TyC_Lineas_Dimension1DataTable
+        Inherits Global.System.Data.TypedTableBase(Of Plantilla_TyC_Lineas_Dimension1Row)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Plantilla_TyC_Lineas_Dimension1"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Plantilla_TyC_Lineas_Dimension1Row
+            Get
+                Return CType(Me.Rows(index),Plantilla_TyC_Lineas_Dimension1Row)
+            End Get
+        End Property
+
+        Public Event Plantilla_TyC_Lineas_Dimension1RowChanging As Plantilla_TyC_Lineas_Dimension1RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension1RowChanged As Plantilla_TyC_Lineas_Dimension1RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension1RowDeleting As Plantilla_TyC_Lineas_Dimension1RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension1RowDeleted As Plantilla_TyC_Lineas_Dimension1RowChangeEventHandler
+
+        Public Overloads Sub AddPlantilla_TyC_Lineas_Dimension1Row(ByVal row As Plantilla_TyC_Lineas_Dimension1Row)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPlantilla_TyC_Lineas_Dimension1Row(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Descripcion As String) As Plantilla_TyC_Lineas_Dimension1Row
+            Dim rowPlantilla_TyC_Lineas_Dimension1Row As Plantilla_TyC_Lineas_Dimension1Row = CType(Me.NewRow,Plantilla_TyC_Lineas_Dimension1Row)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Descripcion}
+            rowPlantilla_TyC_Lineas_Dimension1Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPlantilla_TyC_Lineas_Dimension1Row)
+            Return rowPlantilla_TyC_Lineas_Dimension1Row
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As Plantilla_TyC_Lineas_Dimension1Row
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),Plantilla_TyC_Lineas_Dimension1Row)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Plantilla_TyC_Lineas_Dimension1DataTable = CType(MyBase.Clone,Plantilla_TyC_Lineas_Dimension1DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Plantilla_TyC_Lineas_Dimension1DataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewPlantilla_TyC_Lineas_Dimension1Row() As Plantilla_TyC_Lineas_Dimension1Row
+            Return CType(Me.NewRow,Plantilla_TyC_Lineas_Dimension1Row)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Plantilla_TyC_Lineas_Dimension1Row(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Plantilla_TyC_Lineas_Dimension1Row)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension1RowChanged(Me, New Plantilla_TyC_Lineas_Dimension1RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension1Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension1RowChanging(Me, New Plantilla_TyC_Lineas_Dimension1RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension1Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension1RowDeleted(Me, New Plantilla_TyC_Lineas_Dimension1RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension1Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension1RowDeleting(Me, New Plantilla_TyC_Lineas_Dimension1RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension1Row), e.Action))
+        End Sub
+
+        Public Sub RemovePlantilla_TyC_Lineas_Dimension1Row(ByVal row As Plantilla_TyC_Lineas_Dimension1Row)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Plantilla_TyC_Lineas_Dimension1Row
+        Inherits Global.System.Data.DataRow
+        Private tablePlantilla_TyC_Lineas_Dimension1 As Plantilla_TyC_Lineas_Dimension1DataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePlantilla_TyC_Lineas_Dimension1 = CType(Me.Table,Plantilla_TyC_Lineas_Dimension1DataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension1.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Plantilla_TyC_Lineas_Dimension1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension1.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension1.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension1.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension1.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Plantilla_TyC_Lineas_Dimension1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension1.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension1.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension1.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension1.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Plantilla_TyC_Lineas_Dimension1' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension1.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension1.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension1.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Plantilla_TyC_Lineas_Dimension1RowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Plantilla_TyC_Lineas_Dimension1Row
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Plantilla_TyC_Lineas_Dimension1Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Plantilla_TyC_Lineas_Dimension1Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub Plantilla_TyC_Lineas_Dimension2RowChangeEventHandler(ByVal sender As Object, ByVal e As Plantilla_TyC_Lineas_Dimension2RowChangeEvent)
+
+    Partial Public Class Plantilla_TyC_Lineas_Dimension2DataTable
+        Inherits Global.System.Data.TypedTableBase(Of Plantilla_TyC_Lineas_Dimension2Row)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Plantilla_TyC_Lineas_Dimension2"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Plantilla_TyC_Lineas_Dimension2Row
+            Get
+                Return CType(Me.Rows(index),Plantilla_TyC_Lineas_Dimension2Row)
+            End Get
+        End Property
+
+        Public Event Plantilla_TyC_Lineas_Dimension2RowChanging As Plantilla_TyC_Lineas_Dimension2RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension2RowChanged As Plantilla_TyC_Lineas_Dimension2RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension2RowDeleting As Plantilla_TyC_Lineas_Dimension2RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension2RowDeleted As Plantilla_TyC_Lineas_Dimension2RowChangeEventHandler
+
+        Public Overloads Sub AddPlantilla_TyC_Lineas_Dimension2Row(ByVal row As Plantilla_TyC_Lineas_Dimension2Row)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPlantilla_TyC_Lineas_Dimension2Row(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Descripcion As String) As Plantilla_TyC_Lineas_Dimension2Row
+            Dim rowPlantilla_TyC_Lineas_Dimension2Row As Plantilla_TyC_Lineas_Dimension2Row = CType(Me.NewRow,Plantilla_TyC_Lineas_Dimension2Row)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Descripcion}
+            rowPlantilla_TyC_Lineas_Dimension2Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPlantilla_TyC_Lineas_Dimension2Row)
+            Return rowPlantilla_TyC_Lineas_Dimension2Row
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As Plantilla_TyC_Lineas_Dimension2Row
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),Plantilla_TyC_Lineas_Dimension2Row)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Plantilla_TyC_Lineas_Dimension2DataTable = CType(MyBase.Clone,Plantilla_TyC_Lineas_Dimension2DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Plantilla_TyC_Lineas_Dimension2DataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewPlantilla_TyC_Lineas_Dimension2Row() As Plantilla_TyC_Lineas_Dimension2Row
+            Return CType(Me.NewRow,Plantilla_TyC_Lineas_Dimension2Row)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Plantilla_TyC_Lineas_Dimension2Row(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Plantilla_TyC_Lineas_Dimension2Row)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension2RowChanged(Me, New Plantilla_TyC_Lineas_Dimension2RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension2Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension2RowChanging(Me, New Plantilla_TyC_Lineas_Dimension2RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension2Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension2RowDeleted(Me, New Plantilla_TyC_Lineas_Dimension2RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension2Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension2RowDeleting(Me, New Plantilla_TyC_Lineas_Dimension2RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension2Row), e.Action))
+        End Sub
+
+        Public Sub RemovePlantilla_TyC_Lineas_Dimension2Row(ByVal row As Plantilla_TyC_Lineas_Dimension2Row)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Plantilla_TyC_Lineas_Dimension2Row
+        Inherits Global.System.Data.DataRow
+        Private tablePlantilla_TyC_Lineas_Dimension2 As Plantilla_TyC_Lineas_Dimension2DataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePlantilla_TyC_Lineas_Dimension2 = CType(Me.Table,Plantilla_TyC_Lineas_Dimension2DataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension2.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Plantilla_TyC_Lineas_Dimension2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension2.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension2.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension2.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension2.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Plantilla_TyC_Lineas_Dimension2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension2.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension2.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension2.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension2.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Plantilla_TyC_Lineas_Dimension2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension2.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension2.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension2.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Plantilla_TyC_Lineas_Dimension2RowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Plantilla_TyC_Lineas_Dimension2Row
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Plantilla_TyC_Lineas_Dimension2Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Plantilla_TyC_Lineas_Dimension2Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Public Delegate Sub Plantilla_TyC_Lineas_Dimension3RowChangeEventHandler(ByVal sender As Object, ByVal e As Plantilla_TyC_Lineas_Dimension3RowChangeEvent)
+
+    Partial Public Class Plantilla_TyC_Lineas_Dimension3DataTable
+        Inherits Global.System.Data.TypedTableBase(Of Plantilla_TyC_Lineas_Dimension3Row)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnLinea As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Plantilla_TyC_Lineas_Dimension3"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Plantilla_TyC_Lineas_Dimension3Row
+            Get
+                Return CType(Me.Rows(index),Plantilla_TyC_Lineas_Dimension3Row)
+            End Get
+        End Property
+
+        Public Event Plantilla_TyC_Lineas_Dimension3RowChanging As Plantilla_TyC_Lineas_Dimension3RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension3RowChanged As Plantilla_TyC_Lineas_Dimension3RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension3RowDeleting As Plantilla_TyC_Lineas_Dimension3RowChangeEventHandler
+
+        Public Event Plantilla_TyC_Lineas_Dimension3RowDeleted As Plantilla_TyC_Lineas_Dimension3RowChangeEventHandler
+
+        Public Overloads Sub AddPlantilla_TyC_Lineas_Dimension3Row(ByVal row As Plantilla_TyC_Lineas_Dimension3Row)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPlantilla_TyC_Lineas_Dimension3Row(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Descripcion As String) As Plantilla_TyC_Lineas_Dimension3Row
+            Dim rowPlantilla_TyC_Lineas_Dimension3Row As Plantilla_TyC_Lineas_Dimension3Row = CType(Me.NewRow,Plantilla_TyC_Lineas_Dimension3Row)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Descripcion}
+            rowPlantilla_TyC_Lineas_Dimension3Row.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPlantilla_TyC_Lineas_Dimension3Row)
+            Return rowPlantilla_TyC_Lineas_Dimension3Row
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As Plantilla_TyC_Lineas_Dimension3Row
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),Plantilla_TyC_Lineas_Dimension3Row)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Plantilla_TyC_Lineas_Dimension3DataTable = CType(MyBase.Clone,Plantilla_TyC_Lineas_Dimension3DataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Plantilla_TyC_Lineas_Dimension3DataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewPlantilla_TyC_Lineas_Dimension3Row() As Plantilla_TyC_Lineas_Dimension3Row
+            Return CType(Me.NewRow,Plantilla_TyC_Lineas_Dimension3Row)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Plantilla_TyC_Lineas_Dimension3Row(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Plantilla_TyC_Lineas_Dimension3Row)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension3RowChanged(Me, New Plantilla_TyC_Lineas_Dimension3RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension3Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension3RowChanging(Me, New Plantilla_TyC_Lineas_Dimension3RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension3Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension3RowDeleted(Me, New Plantilla_TyC_Lineas_Dimension3RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension3Row), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Plantilla_TyC_Lineas_Dimension3RowDeleting(Me, New Plantilla_TyC_Lineas_Dimension3RowChangeEvent(CType(e.Row,Plantilla_TyC_Lineas_Dimension3Row), e.Action))
+        End Sub
+
+        Public Sub RemovePlantilla_TyC_Lineas_Dimension3Row(ByVal row As Plantilla_TyC_Lineas_Dimension3Row)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Plantilla_TyC_Lineas_Dimension3Row
+        Inherits Global.System.Data.DataRow
+        Private tablePlantilla_TyC_Lineas_Dimension3 As Plantilla_TyC_Lineas_Dimension3DataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePlantilla_TyC_Lineas_Dimension3 = CType(Me.Table,Plantilla_TyC_Lineas_Dimension3DataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension3.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Plantilla_TyC_Lineas_Dimension3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension3.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension3.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension3.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension3.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Plantilla_TyC_Lineas_Dimension3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension3.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension3.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension3.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePlantilla_TyC_Lineas_Dimension3.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Plantilla_TyC_Lineas_Dimension3' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePlantilla_TyC_Lineas_Dimension3.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePlantilla_TyC_Lineas_Dimension3.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tablePlantilla_TyC_Lineas_Dimension3.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Plantilla_TyC_Lineas_Dimension3RowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Plantilla_TyC_Lineas_Dimension3Row
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Plantilla_TyC_Lineas_Dimension3Row, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Plantilla_TyC_Lineas_Dimension3Row
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

@@ -9,6 +9,7 @@ Partial Public Class DsPreciosProgramados
     Inherits Global.System.Data.DataSet
 
     Private tablePreciosProgramados_Lineas As PreciosProgramados_LineasDataTable
+    Private tablePreciosProgramados_Cabecera As PreciosProgramados_CabeceraDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +27,14 @@ Partial Public Class DsPreciosProgramados
     Public ReadOnly Property PreciosProgramados_Lineas() As PreciosProgramados_LineasDataTable
         Get
             Return Me.tablePreciosProgramados_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property PreciosProgramados_Cabecera() As PreciosProgramados_CabeceraDataTable
+        Get
+            Return Me.tablePreciosProgramados_Cabecera
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsPreciosProgramados
                 Me.tablePreciosProgramados_Lineas.InitVars
             End If
         End If
+        Me.tablePreciosProgramados_Cabecera = CType(MyBase.Tables("PreciosProgramados_Cabecera"),PreciosProgramados_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablePreciosProgramados_Cabecera) Is Nothing) Then
+                Me.tablePreciosProgramados_Cabecera.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsPreciosProgramados
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tablePreciosProgramados_Lineas = New PreciosProgramados_LineasDataTable()
         MyBase.Tables.Add(Me.tablePreciosProgramados_Lineas)
+        Me.tablePreciosProgramados_Cabecera = New PreciosProgramados_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tablePreciosProgramados_Cabecera)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -1984,6 +2001,255 @@ Partial Public Class DsPreciosProgramados
             End Get
         End Property
     End Class
+    Public Delegate Sub PreciosProgramados_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As PreciosProgramados_CabeceraRowChangeEvent)
+
+    Partial Public Class PreciosProgramados_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of PreciosProgramados_CabeceraRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnFecha As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "PreciosProgramados_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As PreciosProgramados_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),PreciosProgramados_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event PreciosProgramados_CabeceraRowChanging As PreciosProgramados_CabeceraRowChangeEventHandler
+
+        Public Event PreciosProgramados_CabeceraRowChanged As PreciosProgramados_CabeceraRowChangeEventHandler
+
+        Public Event PreciosProgramados_CabeceraRowDeleting As PreciosProgramados_CabeceraRowChangeEventHandler
+
+        Public Event PreciosProgramados_CabeceraRowDeleted As PreciosProgramados_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddPreciosProgramados_CabeceraRow(ByVal row As PreciosProgramados_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddPreciosProgramados_CabeceraRow(ByVal Codigo As Decimal, ByVal Fecha As Date, ByVal Descripcion As String) As PreciosProgramados_CabeceraRow
+            Dim rowPreciosProgramados_CabeceraRow As PreciosProgramados_CabeceraRow = CType(Me.NewRow,PreciosProgramados_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Fecha, Descripcion}
+            rowPreciosProgramados_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowPreciosProgramados_CabeceraRow)
+            Return rowPreciosProgramados_CabeceraRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As PreciosProgramados_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),PreciosProgramados_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As PreciosProgramados_CabeceraDataTable = CType(MyBase.Clone,PreciosProgramados_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New PreciosProgramados_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewPreciosProgramados_CabeceraRow() As PreciosProgramados_CabeceraRow
+            Return CType(Me.NewRow,PreciosProgramados_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New PreciosProgramados_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(PreciosProgramados_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent PreciosProgramados_CabeceraRowChanged(Me, New PreciosProgramados_CabeceraRowChangeEvent(CType(e.Row,PreciosProgramados_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent PreciosProgramados_CabeceraRowChanging(Me, New PreciosProgramados_CabeceraRowChangeEvent(CType(e.Row,PreciosProgramados_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent PreciosProgramados_CabeceraRowDeleted(Me, New PreciosProgramados_CabeceraRowChangeEvent(CType(e.Row,PreciosProgramados_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent PreciosProgramados_CabeceraRowDeleting(Me, New PreciosProgramados_CabeceraRowChangeEvent(CType(e.Row,PreciosProgramados_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemovePreciosProgramados_CabeceraRow(ByVal row As PreciosProgramados_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class PreciosProgramados_CabeceraRow
+        Inherits Global.System.Data.DataRow
+        Private tablePreciosProgramados_Cabecera As PreciosProgramados_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tablePreciosProgramados_Cabecera = CType(Me.Table,PreciosProgramados_CabeceraDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePreciosProgramados_Cabecera.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'PreciosProgramados_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePreciosProgramados_Cabecera.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tablePreciosProgramados_Cabecera.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tablePreciosProgramados_Cabecera.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tablePreciosProgramados_Cabecera.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'PreciosProgramados_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePreciosProgramados_Cabecera.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechaNull() As Boolean
+            Return Me.IsNull(Me.tablePreciosProgramados_Cabecera.FechaColumn)
+        End Function
+
+        Public Sub SetFechaNull()
+            Me(Me.tablePreciosProgramados_Cabecera.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePreciosProgramados_Cabecera.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'PreciosProgramados_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePreciosProgramados_Cabecera.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tablePreciosProgramados_Cabecera.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tablePreciosProgramados_Cabecera.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class PreciosProgramados_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As PreciosProgramados_CabeceraRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As PreciosProgramados_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As PreciosProgramados_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
 
 Namespace DsPreciosProgramadosTableAdapters

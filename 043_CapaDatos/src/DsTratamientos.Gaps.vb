@@ -9,6 +9,7 @@ Partial Public Class DsTratamientos
     Inherits Global.System.Data.DataSet
 
     Private tableTratamientos_Lineas As Tratamientos_LineasDataTable
+    Private tableTratamientos As TratamientosDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +27,14 @@ Partial Public Class DsTratamientos
     Public ReadOnly Property Tratamientos_Lineas() As Tratamientos_LineasDataTable
         Get
             Return Me.tableTratamientos_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Tratamientos() As TratamientosDataTable
+        Get
+            Return Me.tableTratamientos
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsTratamientos
                 Me.tableTratamientos_Lineas.InitVars
             End If
         End If
+        Me.tableTratamientos = CType(MyBase.Tables("Tratamientos"),TratamientosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTratamientos) Is Nothing) Then
+                Me.tableTratamientos.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,9 @@ Partial Public Class DsTratamientos
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableTratamientos_Lineas = New Tratamientos_LineasDataTable()
         MyBase.Tables.Add(Me.tableTratamientos_Lineas)
+        Me.tableTratamientos = New TratamientosDataTable()
+        MyBase.Tables.Add(Me.tableTratamientos)
+        MyBase.Relations.Add(New Global.System.Data.DataRelation("FK_Tratamientos_Lineas_Tratamientos", New Global.System.Data.DataColumn() {Me.tableTratamientos.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableTratamientos_Lineas.CodigoColumn}, false))
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -442,4 +460,253 @@ Partial Public Class DsTratamientos
             End Get
         End Property
     End Class
+    Public Delegate Sub TratamientosRowChangeEventHandler(ByVal sender As Object, ByVal e As TratamientosRowChangeEvent)
+
+    Partial Public Class TratamientosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TratamientosRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+        Private columnAplicarDtoGeneralDelArticulo As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Tratamientos"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property AplicarDtoGeneralDelArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAplicarDtoGeneralDelArticulo
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TratamientosRow
+            Get
+                Return CType(Me.Rows(index),TratamientosRow)
+            End Get
+        End Property
+
+        Public Event TratamientosRowChanging As TratamientosRowChangeEventHandler
+
+        Public Event TratamientosRowChanged As TratamientosRowChangeEventHandler
+
+        Public Event TratamientosRowDeleting As TratamientosRowChangeEventHandler
+
+        Public Event TratamientosRowDeleted As TratamientosRowChangeEventHandler
+
+        Public Overloads Sub AddTratamientosRow(ByVal row As TratamientosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTratamientosRow(ByVal Codigo As Decimal, ByVal Descripcion As String, ByVal AplicarDtoGeneralDelArticulo As Boolean) As TratamientosRow
+            Dim rowTratamientosRow As TratamientosRow = CType(Me.NewRow,TratamientosRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion, AplicarDtoGeneralDelArticulo}
+            rowTratamientosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTratamientosRow)
+            Return rowTratamientosRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As TratamientosRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),TratamientosRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As TratamientosDataTable = CType(MyBase.Clone,TratamientosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New TratamientosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnAplicarDtoGeneralDelArticulo = MyBase.Columns("AplicarDtoGeneralDelArticulo")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnAplicarDtoGeneralDelArticulo = New Global.System.Data.DataColumn("AplicarDtoGeneralDelArticulo", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAplicarDtoGeneralDelArticulo)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewTratamientosRow() As TratamientosRow
+            Return CType(Me.NewRow,TratamientosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New TratamientosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TratamientosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent TratamientosRowChanged(Me, New TratamientosRowChangeEvent(CType(e.Row,TratamientosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent TratamientosRowChanging(Me, New TratamientosRowChangeEvent(CType(e.Row,TratamientosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent TratamientosRowDeleted(Me, New TratamientosRowChangeEvent(CType(e.Row,TratamientosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent TratamientosRowDeleting(Me, New TratamientosRowChangeEvent(CType(e.Row,TratamientosRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTratamientosRow(ByVal row As TratamientosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class TratamientosRow
+        Inherits Global.System.Data.DataRow
+        Private tableTratamientos As TratamientosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTratamientos = CType(Me.Table,TratamientosDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTratamientos.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Tratamientos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTratamientos.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableTratamientos.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableTratamientos.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTratamientos.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Tratamientos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTratamientos.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableTratamientos.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableTratamientos.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property AplicarDtoGeneralDelArticulo() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableTratamientos.AplicarDtoGeneralDelArticuloColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AplicarDtoGeneralDelArticulo' in table 'Tratamientos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTratamientos.AplicarDtoGeneralDelArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAplicarDtoGeneralDelArticuloNull() As Boolean
+            Return Me.IsNull(Me.tableTratamientos.AplicarDtoGeneralDelArticuloColumn)
+        End Function
+
+        Public Sub SetAplicarDtoGeneralDelArticuloNull()
+            Me(Me.tableTratamientos.AplicarDtoGeneralDelArticuloColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class TratamientosRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As TratamientosRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As TratamientosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As TratamientosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

@@ -1,0 +1,273 @@
+Option Strict Off
+Option Explicit On
+
+' The typed DataSet DsTiposClientes: the tables and columns its callers (008's exporters and importers, the forms that
+' bind it) name, in the designer's shape.
+Partial Public Class DsTiposClientes
+    Inherits Global.System.Data.DataSet
+
+    Private tableTipos_Clientes As Tipos_ClientesDataTable
+
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Tipos_Clientes() As Tipos_ClientesDataTable
+        Get
+            Return Me.tableTipos_Clientes
+        End Get
+    End Property
+
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As DsTiposClientes = CType(MyBase.Clone,DsTiposClientes)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableTipos_Clientes = CType(MyBase.Tables("Tipos_Clientes"),Tipos_ClientesDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTipos_Clientes) Is Nothing) Then
+                Me.tableTipos_Clientes.InitVars
+            End If
+        End If
+    End Sub
+
+    Private Sub InitClass()
+        Me.DataSetName = "DsTiposClientes"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/DsTiposClientes.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableTipos_Clientes = New Tipos_ClientesDataTable()
+        MyBase.Tables.Add(Me.tableTipos_Clientes)
+    End Sub
+
+    Public Delegate Sub Tipos_ClientesRowChangeEventHandler(ByVal sender As Object, ByVal e As Tipos_ClientesRowChangeEvent)
+
+    Partial Public Class Tipos_ClientesDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Tipos_ClientesRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Tipos_Clientes"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Tipos_ClientesRow
+            Get
+                Return CType(Me.Rows(index),Tipos_ClientesRow)
+            End Get
+        End Property
+
+        Public Event Tipos_ClientesRowChanging As Tipos_ClientesRowChangeEventHandler
+
+        Public Event Tipos_ClientesRowChanged As Tipos_ClientesRowChangeEventHandler
+
+        Public Event Tipos_ClientesRowDeleting As Tipos_ClientesRowChangeEventHandler
+
+        Public Event Tipos_ClientesRowDeleted As Tipos_ClientesRowChangeEventHandler
+
+        Public Overloads Sub AddTipos_ClientesRow(ByVal row As Tipos_ClientesRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTipos_ClientesRow(ByVal Codigo As Decimal, ByVal Descripcion As String) As Tipos_ClientesRow
+            Dim rowTipos_ClientesRow As Tipos_ClientesRow = CType(Me.NewRow,Tipos_ClientesRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion}
+            rowTipos_ClientesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTipos_ClientesRow)
+            Return rowTipos_ClientesRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As Tipos_ClientesRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),Tipos_ClientesRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Tipos_ClientesDataTable = CType(MyBase.Clone,Tipos_ClientesDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Tipos_ClientesDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewTipos_ClientesRow() As Tipos_ClientesRow
+            Return CType(Me.NewRow,Tipos_ClientesRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Tipos_ClientesRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Tipos_ClientesRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Tipos_ClientesRowChanged(Me, New Tipos_ClientesRowChangeEvent(CType(e.Row,Tipos_ClientesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Tipos_ClientesRowChanging(Me, New Tipos_ClientesRowChangeEvent(CType(e.Row,Tipos_ClientesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Tipos_ClientesRowDeleted(Me, New Tipos_ClientesRowChangeEvent(CType(e.Row,Tipos_ClientesRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Tipos_ClientesRowDeleting(Me, New Tipos_ClientesRowChangeEvent(CType(e.Row,Tipos_ClientesRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTipos_ClientesRow(ByVal row As Tipos_ClientesRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Tipos_ClientesRow
+        Inherits Global.System.Data.DataRow
+        Private tableTipos_Clientes As Tipos_ClientesDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTipos_Clientes = CType(Me.Table,Tipos_ClientesDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTipos_Clientes.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Tipos_Clientes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTipos_Clientes.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableTipos_Clientes.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableTipos_Clientes.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTipos_Clientes.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Tipos_Clientes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTipos_Clientes.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableTipos_Clientes.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableTipos_Clientes.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Tipos_ClientesRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Tipos_ClientesRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Tipos_ClientesRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Tipos_ClientesRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+End Class
