@@ -17,7 +17,7 @@ Partial Public Class FiscalBaseProvider
     Private _serverConnectionString As String               'para acceso a bbdd del SERVIDOR apache y que gestiona comunic clientes/servidor
 
     Private _taxProcess As BdpNetTaxProcess
-    Private _cmdTaxes As VellaLio.Taxes.SharedBdpNet.ICmdTaxes
+    Private _cmdTaxes As VellaLio.Taxes.SharedRenverelNet.ICmdTaxes
     Private _lockFactory As ControlFiscal.IControlFiscalBloqueoFactory
 
     Private _configValue1 As String

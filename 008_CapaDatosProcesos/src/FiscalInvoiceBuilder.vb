@@ -1,4 +1,4 @@
-Imports VellaLio.Taxes.SharedBdpNet.DTOs
+Imports VellaLio.Taxes.SharedRenverelNet.DTOs
 Imports CapaDatos
 Imports CapaUtil
 Imports ControlFiscal
