@@ -63,6 +63,104 @@ Partial Public Class FiscalBaseProvider
 
 #End Region
 
+
+#Region "Proveedor fiscal"
+
+    ''' <summary>
+    ''' The folder of the management resources this provider runs with: the application's data folder.
+    ''' </summary>
+    Private Shared Function GetDirOfRSRCtoRunG() As String
+        Return CapaUtil.zClsAplicacion.Rutas.DatosAplicacion
+    End Function
+
+    Protected Overrides ReadOnly Property ProviderName As String
+        Get
+            Return "VellaLio.Taxes.Bdp-Net"
+        End Get
+    End Property
+
+    Protected Overrides Function ResolveConfigValue(ByVal value As String) As String
+        Return If(value, "").Trim()
+    End Function
+
+    ''' <summary>
+    ''' The provider and, when it answers, its fiscal core; "" while nothing is to be reported.
+    ''' </summary>
+    Public Overrides Function GetProviderInfo(Optional ByVal controlaNF As Boolean = False) As String
+        If Not IsConnected() Then Return String.Format("{0}: sin conexión con el núcleo fiscal", ProviderName)
+        Return ""
+    End Function
+
+    Public Overrides ReadOnly Property ProviderVersion As String
+        Get
+            Return GetSoftwareVersion()
+        End Get
+    End Property
+
+    Public Overrides Sub Initialize()
+        _initialized = True
+    End Sub
+
+    ''' <summary>
+    ''' No user is refused by this provider: no message and no user list.
+    ''' </summary>
+    Public Overrides Function ValidateUsers(ByVal users As List(Of ControlFiscal.IConfigUsuarioEntity)) As (String, String)
+        Return ("", "")
+    End Function
+
+    Public Overrides Sub ShowConfigDialog(Optional ByVal owner As Form = Nothing)
+    End Sub
+
+    Public Overrides Function CanUserOperate(ByVal user As ControlFiscal.IConfigUsuarioEntity, Optional ByVal force As Boolean = False) As Boolean
+        Return _initialized OrElse force
+    End Function
+
+    ''' <summary>
+    ''' The fiscal core accepts documents as they are: no message.
+    ''' </summary>
+    Public Overrides Function FormatDocument(ByVal document As ControlFiscal.IDocumentoFiscalNativo, ByVal options As Object) As String
+        Return ""
+    End Function
+
+    Public Overrides Sub ShowLog(ByVal owner As Form)
+    End Sub
+
+    Public Overrides Sub ShowSettings(ByVal owner As Form)
+    End Sub
+
+    Public Overrides Sub ShowAbout(ByVal owner As Form)
+    End Sub
+
+    Public Overrides Sub SetCutoffDate(ByVal cutoffDate As Date)
+        _endDate = cutoffDate
+    End Sub
+
+    Public Overrides Function GetDatabase() As ControlFiscal.IControlFiscalBaseDatos
+        Return Nothing
+    End Function
+
+    Public Overrides Function GetSoftwareName() As String
+        Return GetType(FiscalBaseProvider).Assembly.GetName().Name
+    End Function
+
+    Public Overrides Function GetSoftwareVersion() As String
+        Return GetType(FiscalBaseProvider).Assembly.GetName().Version.ToString()
+    End Function
+
+    ''' <summary>
+    ''' True when the fiscal core answers an echo.
+    ''' </summary>
+    Public Overrides Function IsConnected() As Boolean
+        If _cmdTaxes Is Nothing Then Return False
+        Dim Eco As VellaLio.Taxes.SharedRenverelNet.DTOs.CmdEcho_OUT = _cmdTaxes.ComandoEcho(New VellaLio.Taxes.SharedRenverelNet.DTOs.CmdEcho_IN With {.EchoIn = ProviderName})
+        Return Eco IsNot Nothing AndAlso String.IsNullOrEmpty(Eco.ErrorDescripcion)
+    End Function
+
+    Public Overrides Function IsEnabled() As Boolean
+        Return _initialized
+    End Function
+
+#End Region
 End Class
 
 ''' <summary>
