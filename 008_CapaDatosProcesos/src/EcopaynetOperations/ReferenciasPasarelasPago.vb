@@ -42,6 +42,70 @@ Namespace EcopaynetOperations
 
     End Interface
 
+
+    ''' <summary>
+    ''' The RefundByReferenceResponse message: its body carries the gateway's RefundByReferenceResult.
+    ''' </summary>
+    <MessageContract(WrapperName:="RefundByReferenceResponse", WrapperNamespace:="https://pps.ecopaynet.com/", IsWrapped:=True)>
+    Public Class RefundByReferenceResponse
+        <MessageBodyMember([Namespace]:="https://pps.ecopaynet.com/", Order:=0)>
+        Public RefundByReferenceResult As RefundByReferenceResult
+    End Class
+
+    ''' <summary>
+    ''' The PreauthorizationConfirmByReference message: its body carries the request.
+    ''' </summary>
+    <MessageContract(WrapperName:="PreauthorizationConfirmByReference", WrapperNamespace:="https://pps.ecopaynet.com/", IsWrapped:=True)>
+    Public Class PreauthorizationConfirmRequest
+        <MessageBodyMember([Namespace]:="https://pps.ecopaynet.com/", Order:=0)>
+        Public request As PreauthorizationConfirmByReferenceRequest
+    End Class
+
+    ''' <summary>
+    ''' The PreauthorizationConfirmResponse message: its body carries the gateway's PreauthorizationConfirmByReferenceResult.
+    ''' </summary>
+    <MessageContract(WrapperName:="PreauthorizationConfirmResponse", WrapperNamespace:="https://pps.ecopaynet.com/", IsWrapped:=True)>
+    Public Class PreauthorizationConfirmResponse
+        <MessageBodyMember([Namespace]:="https://pps.ecopaynet.com/", Order:=0)>
+        Public PreauthorizationConfirmByReferenceResult As PreauthorizationConfirmByReferenceResult
+    End Class
+
+    ''' <summary>
+    ''' The PreauthorizationSubstituteByReference message: its body carries the request.
+    ''' </summary>
+    <MessageContract(WrapperName:="PreauthorizationSubstituteByReference", WrapperNamespace:="https://pps.ecopaynet.com/", IsWrapped:=True)>
+    Public Class PreauthorizationSubstituteRequest
+        <MessageBodyMember([Namespace]:="https://pps.ecopaynet.com/", Order:=0)>
+        Public request As PreauthorizationSubstituteByReferenceRequest
+    End Class
+
+    ''' <summary>
+    ''' The PreauthorizationSubstituteResponse message: its body carries the gateway's PreauthorizationSubstituteByReferenceResult.
+    ''' </summary>
+    <MessageContract(WrapperName:="PreauthorizationSubstituteResponse", WrapperNamespace:="https://pps.ecopaynet.com/", IsWrapped:=True)>
+    Public Class PreauthorizationSubstituteResponse
+        <MessageBodyMember([Namespace]:="https://pps.ecopaynet.com/", Order:=0)>
+        Public PreauthorizationSubstituteByReferenceResult As PreauthorizationSubstituteByReferenceResult
+    End Class
+
+    ''' <summary>
+    ''' The PreauthorizationCancelByReference message: its body carries the request.
+    ''' </summary>
+    <MessageContract(WrapperName:="PreauthorizationCancelByReference", WrapperNamespace:="https://pps.ecopaynet.com/", IsWrapped:=True)>
+    Public Class PreauthorizationCancelRequest
+        <MessageBodyMember([Namespace]:="https://pps.ecopaynet.com/", Order:=0)>
+        Public request As PreauthorizationCancelByReferenceRequest
+    End Class
+
+    ''' <summary>
+    ''' The PreauthorizationCancelResponse message: its body carries the gateway's PreauthorizationCancelByReferenceResult.
+    ''' </summary>
+    <MessageContract(WrapperName:="PreauthorizationCancelResponse", WrapperNamespace:="https://pps.ecopaynet.com/", IsWrapped:=True)>
+    Public Class PreauthorizationCancelResponse
+        <MessageBodyMember([Namespace]:="https://pps.ecopaynet.com/", Order:=0)>
+        Public PreauthorizationCancelByReferenceResult As PreauthorizationCancelByReferenceResult
+    End Class
+
 End Namespace
 
 Namespace EcopaynetPayBayLink
@@ -66,6 +130,16 @@ Namespace EcopaynetPayBayLink
         Function GenerateIDAsync(ByVal request As GenerateIdRequest) As System.Threading.Tasks.Task(Of GenerateIdResponse)
 
     End Interface
+
+
+    ''' <summary>
+    ''' The GenerateIdResponse message: its body carries the gateway's GenerateIDResult.
+    ''' </summary>
+    <MessageContract(WrapperName:="GenerateIdResponse", WrapperNamespace:="https://pps.ecopaynet.com/", IsWrapped:=True)>
+    Public Class GenerateIdResponse
+        <MessageBodyMember([Namespace]:="https://pps.ecopaynet.com/", Order:=0)>
+        Public GenerateIDResult As GenerateIDResult
+    End Class
 
 End Namespace
 
