@@ -159,8 +159,15 @@ Partial Friend Class WebApiClient
     End Function
 #End Region
 
+    ''' <summary>
+    ''' Adds a trace line to the configured log, when there is one.
+    ''' </summary>
+    Private Sub LogDebug(ByVal texto As String)
+        Me.log?.AnyadirMensaje(texto)
+    End Sub
+
     Public Sub Dispose() Implements IDisposable.Dispose
-        Me.log.Debug("DISPOSE")
+        Me.LogDebug("DISPOSE")
         Me.cliente.Dispose()
     End Sub
 End Class

@@ -1,5 +1,15 @@
 Public Class WalletModels
 
+    ''' <summary>
+    ''' How the wallet API client connects: the API's base address, the time a request may take and
+    ''' the log its calls are traced to.
+    ''' </summary>
+    Public Class ApiClientConfig
+        Public Property BaseUrl As String
+        Public Property TimeoutRequest As TimeSpan = TimeSpan.FromSeconds(30)
+        Public Property Log As CapaUtil.ILog
+    End Class
+
 #Region "Generics"
     ''' <summary>
     ''' Data is the only public member. The fields inherited from RecordBase are private to
