@@ -25,4 +25,62 @@ Partial Public Class FileLogger
         Warning = 3
         [Error] = 4
     End Enum
+
+    Private _activo As Boolean = True
+
+    ''' <summary>
+    ''' A log written to the file logName in the application's logs folder.
+    ''' </summary>
+    Public Sub New(ByVal logName As String)
+        _logName = logName
+        _senders = New List(Of PackageSenderBase)
+    End Sub
+
+    Private ReadOnly Property RutaFichero As String
+        Get
+            Return IO.Path.Combine(zClsAplicacion.Rutas.Logs, _logName)
+        End Get
+    End Property
+
+    Public Property MaxMensajes As Integer Implements ILog.MaxMensajes
+
+    Public ReadOnly Property Activo As Boolean Implements ILog.Activo
+        Get
+            Return _activo
+        End Get
+    End Property
+
+    Public Sub Activar() Implements ILog.Activar
+        _activo = True
+    End Sub
+
+    Public Sub Desactivar() Implements ILog.Desactivar
+        _activo = False
+    End Sub
+
+    ''' <summary>
+    ''' Empties the log file.
+    ''' </summary>
+    Public Sub Borrar() Implements ILog.Borrar
+        If IO.File.Exists(RutaFichero) Then IO.File.Delete(RutaFichero)
+    End Sub
+
+    ''' <summary>
+    ''' Appends a dated line to the file (while the log is active) and tells the listeners.
+    ''' </summary>
+    Public Sub AnyadirMensaje(ByVal Mensaje As String) Implements ILog.AnyadirMensaje
+        If Not _activo OrElse String.IsNullOrEmpty(Mensaje) Then Return
+        IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(RutaFichero))
+        IO.File.AppendAllText(RutaFichero, String.Format("{0:yyyy-MM-dd HH:mm:ss} {1}{2}", DateTime.Now, Mensaje, Environment.NewLine))
+        RaiseEvent MessageLogged(Mensaje)
+    End Sub
+
+    Public Sub AnyadirMensaje(ByVal format As String, ParamArray args() As Object) Implements ILog.AnyadirMensaje
+        AnyadirMensaje(String.Format(format, args))
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        _senders?.Clear()
+        _disposedValue = True
+    End Sub
 End Class
