@@ -27,4 +27,11 @@
         End Set
     End Property
 
+    ''' <summary>
+    ''' The cancelled order.
+    ''' </summary>
+    <Serializable()>
+    Public Class ResponseData
+        Public Property order_id As String
+    End Class
 End Class
