@@ -9925,3 +9925,52 @@ CREATE TABLE [dbo].[Tratamientos] (
     CONSTRAINT [PK_Tratamientos] PRIMARY KEY ([Codigo])
 )
 GO
+
+CREATE TABLE [dbo].[Control_AlmacenVirtual] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Control_AlmacenVirtual] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Config_Webhooks] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Config_Webhooks] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Webhooks] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Url] varchar(1024) NULL,
+    [Activo] bit NULL,
+    [TipoExportacion] decimal(5, 0) NULL,
+    CONSTRAINT [PK_Webhooks] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Webhooks_Eventos] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea_Webhook] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Activo] bit NULL,
+    [IdEvento] decimal(10, 0) NULL,
+    [MetodoEnvio] decimal(5, 0) NULL,
+    [Path] varchar(1024) NULL,
+    CONSTRAINT [PK_Webhooks_Eventos] PRIMARY KEY ([Codigo], [Linea_Webhook], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Webhook_Parametros] (
+    [Codigo] decimal(10, 0) NOT NULL,
+    [Linea_Webhook] decimal(10, 0) NOT NULL,
+    [Linea_Evento] decimal(10, 0) NOT NULL,
+    [Linea] decimal(10, 0) NOT NULL,
+    [Activo] bit NULL,
+    [Clave] varchar(255) NULL,
+    [Valor] varchar(1024) NULL,
+    CONSTRAINT [PK_Webhook_Parametros] PRIMARY KEY ([Codigo], [Linea_Webhook], [Linea_Evento], [Linea])
+)
+GO

@@ -1,4 +1,4 @@
-Imports CapaUtil = CapaUtil
+Imports CapaUtil
 Imports System.Threading
 Imports System.Threading.Tasks
 Imports CapaDatos

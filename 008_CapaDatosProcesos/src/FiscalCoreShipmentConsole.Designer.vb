@@ -231,7 +231,7 @@ Partial Class FiscalCoreShipmentConsole
         Me.QrCodeControl.ByteNumber = 0
         Me.QrCodeControl.Caption = "123"
         Me.QrCodeControl.CCData = "991234-abcd"
-        Me.QrCodeControl.CodeType = AbcnetDualLib.AbcnetDual.bCode.QRCode
+        Me.QrCodeControl.CodeType = AbcnetDualLib.AbcnetDual.bCode.eQRCode
         Me.QrCodeControl.CodeTypeValue = 86
         Me.QrCodeControl.Columns = 0
         Me.QrCodeControl.DefResolution = 96

@@ -9,6 +9,7 @@ Partial Public Class DsConfigSMS
     Inherits Global.System.Data.DataSet
 
     Private tableConfig_SMS As Config_SMSDataTable
+    Private tableTextos_SMS As Textos_SMSDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +27,14 @@ Partial Public Class DsConfigSMS
     Public ReadOnly Property Config_SMS() As Config_SMSDataTable
         Get
             Return Me.tableConfig_SMS
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Textos_SMS() As Textos_SMSDataTable
+        Get
+            Return Me.tableTextos_SMS
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsConfigSMS
                 Me.tableConfig_SMS.InitVars
             End If
         End If
+        Me.tableTextos_SMS = CType(MyBase.Tables("Textos_SMS"),Textos_SMSDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTextos_SMS) Is Nothing) Then
+                Me.tableTextos_SMS.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsConfigSMS
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableConfig_SMS = New Config_SMSDataTable()
         MyBase.Tables.Add(Me.tableConfig_SMS)
+        Me.tableTextos_SMS = New Textos_SMSDataTable()
+        MyBase.Tables.Add(Me.tableTextos_SMS)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -561,4 +578,222 @@ Partial Public Class DsConfigSMS
             End Get
         End Property
     End Class
+    Public Delegate Sub Textos_SMSRowChangeEventHandler(ByVal sender As Object, ByVal e As Textos_SMSRowChangeEvent)
+
+    Partial Public Class Textos_SMSDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Textos_SMSRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnTexto As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Textos_SMS"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property TextoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTexto
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Textos_SMSRow
+            Get
+                Return CType(Me.Rows(index),Textos_SMSRow)
+            End Get
+        End Property
+
+        Public Event Textos_SMSRowChanging As Textos_SMSRowChangeEventHandler
+
+        Public Event Textos_SMSRowChanged As Textos_SMSRowChangeEventHandler
+
+        Public Event Textos_SMSRowDeleting As Textos_SMSRowChangeEventHandler
+
+        Public Event Textos_SMSRowDeleted As Textos_SMSRowChangeEventHandler
+
+        Public Overloads Sub AddTextos_SMSRow(ByVal row As Textos_SMSRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTextos_SMSRow(ByVal Codigo As Decimal, ByVal Texto As String) As Textos_SMSRow
+            Dim rowTextos_SMSRow As Textos_SMSRow = CType(Me.NewRow,Textos_SMSRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Texto}
+            rowTextos_SMSRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTextos_SMSRow)
+            Return rowTextos_SMSRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As Textos_SMSRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),Textos_SMSRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Textos_SMSDataTable = CType(MyBase.Clone,Textos_SMSDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Textos_SMSDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnTexto = MyBase.Columns("Texto")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnTexto = New Global.System.Data.DataColumn("Texto", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTexto)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewTextos_SMSRow() As Textos_SMSRow
+            Return CType(Me.NewRow,Textos_SMSRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Textos_SMSRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Textos_SMSRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Textos_SMSRowChanged(Me, New Textos_SMSRowChangeEvent(CType(e.Row,Textos_SMSRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Textos_SMSRowChanging(Me, New Textos_SMSRowChangeEvent(CType(e.Row,Textos_SMSRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Textos_SMSRowDeleted(Me, New Textos_SMSRowChangeEvent(CType(e.Row,Textos_SMSRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Textos_SMSRowDeleting(Me, New Textos_SMSRowChangeEvent(CType(e.Row,Textos_SMSRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTextos_SMSRow(ByVal row As Textos_SMSRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Textos_SMSRow
+        Inherits Global.System.Data.DataRow
+        Private tableTextos_SMS As Textos_SMSDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTextos_SMS = CType(Me.Table,Textos_SMSDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTextos_SMS.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Textos_SMS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTextos_SMS.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableTextos_SMS.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableTextos_SMS.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Texto() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableTextos_SMS.TextoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Texto' in table 'Textos_SMS' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTextos_SMS.TextoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTextoNull() As Boolean
+            Return Me.IsNull(Me.tableTextos_SMS.TextoColumn)
+        End Function
+
+        Public Sub SetTextoNull()
+            Me(Me.tableTextos_SMS.TextoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Textos_SMSRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Textos_SMSRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Textos_SMSRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Textos_SMSRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

@@ -9,6 +9,7 @@ Partial Public Class DsControl_AlmacenVirtual
     Inherits Global.System.Data.DataSet
 
     Private tableControl_AlmacenVirtual_Lineas As Control_AlmacenVirtual_LineasDataTable
+    Private tableControl_AlmacenVirtual As Control_AlmacenVirtualDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +27,14 @@ Partial Public Class DsControl_AlmacenVirtual
     Public ReadOnly Property Control_AlmacenVirtual_Lineas() As Control_AlmacenVirtual_LineasDataTable
         Get
             Return Me.tableControl_AlmacenVirtual_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Control_AlmacenVirtual() As Control_AlmacenVirtualDataTable
+        Get
+            Return Me.tableControl_AlmacenVirtual
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsControl_AlmacenVirtual
                 Me.tableControl_AlmacenVirtual_Lineas.InitVars
             End If
         End If
+        Me.tableControl_AlmacenVirtual = CType(MyBase.Tables("Control_AlmacenVirtual"),Control_AlmacenVirtualDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableControl_AlmacenVirtual) Is Nothing) Then
+                Me.tableControl_AlmacenVirtual.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsControl_AlmacenVirtual
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableControl_AlmacenVirtual_Lineas = New Control_AlmacenVirtual_LineasDataTable()
         MyBase.Tables.Add(Me.tableControl_AlmacenVirtual_Lineas)
+        Me.tableControl_AlmacenVirtual = New Control_AlmacenVirtualDataTable()
+        MyBase.Tables.Add(Me.tableControl_AlmacenVirtual)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -416,4 +433,222 @@ Partial Public Class DsControl_AlmacenVirtual
             End Get
         End Property
     End Class
+    Public Delegate Sub Control_AlmacenVirtualRowChangeEventHandler(ByVal sender As Object, ByVal e As Control_AlmacenVirtualRowChangeEvent)
+
+    Partial Public Class Control_AlmacenVirtualDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Control_AlmacenVirtualRow)
+        Private columnCodigo As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Control_AlmacenVirtual"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Control_AlmacenVirtualRow
+            Get
+                Return CType(Me.Rows(index),Control_AlmacenVirtualRow)
+            End Get
+        End Property
+
+        Public Event Control_AlmacenVirtualRowChanging As Control_AlmacenVirtualRowChangeEventHandler
+
+        Public Event Control_AlmacenVirtualRowChanged As Control_AlmacenVirtualRowChangeEventHandler
+
+        Public Event Control_AlmacenVirtualRowDeleting As Control_AlmacenVirtualRowChangeEventHandler
+
+        Public Event Control_AlmacenVirtualRowDeleted As Control_AlmacenVirtualRowChangeEventHandler
+
+        Public Overloads Sub AddControl_AlmacenVirtualRow(ByVal row As Control_AlmacenVirtualRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddControl_AlmacenVirtualRow(ByVal Codigo As Decimal, ByVal Descripcion As String) As Control_AlmacenVirtualRow
+            Dim rowControl_AlmacenVirtualRow As Control_AlmacenVirtualRow = CType(Me.NewRow,Control_AlmacenVirtualRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion}
+            rowControl_AlmacenVirtualRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowControl_AlmacenVirtualRow)
+            Return rowControl_AlmacenVirtualRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As Control_AlmacenVirtualRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),Control_AlmacenVirtualRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Control_AlmacenVirtualDataTable = CType(MyBase.Clone,Control_AlmacenVirtualDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Control_AlmacenVirtualDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
+        End Sub
+
+        Public Function NewControl_AlmacenVirtualRow() As Control_AlmacenVirtualRow
+            Return CType(Me.NewRow,Control_AlmacenVirtualRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Control_AlmacenVirtualRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Control_AlmacenVirtualRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Control_AlmacenVirtualRowChanged(Me, New Control_AlmacenVirtualRowChangeEvent(CType(e.Row,Control_AlmacenVirtualRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Control_AlmacenVirtualRowChanging(Me, New Control_AlmacenVirtualRowChangeEvent(CType(e.Row,Control_AlmacenVirtualRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Control_AlmacenVirtualRowDeleted(Me, New Control_AlmacenVirtualRowChangeEvent(CType(e.Row,Control_AlmacenVirtualRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Control_AlmacenVirtualRowDeleting(Me, New Control_AlmacenVirtualRowChangeEvent(CType(e.Row,Control_AlmacenVirtualRow), e.Action))
+        End Sub
+
+        Public Sub RemoveControl_AlmacenVirtualRow(ByVal row As Control_AlmacenVirtualRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Control_AlmacenVirtualRow
+        Inherits Global.System.Data.DataRow
+        Private tableControl_AlmacenVirtual As Control_AlmacenVirtualDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableControl_AlmacenVirtual = CType(Me.Table,Control_AlmacenVirtualDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableControl_AlmacenVirtual.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Control_AlmacenVirtual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableControl_AlmacenVirtual.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoNull() As Boolean
+            Return Me.IsNull(Me.tableControl_AlmacenVirtual.CodigoColumn)
+        End Function
+
+        Public Sub SetCodigoNull()
+            Me(Me.tableControl_AlmacenVirtual.CodigoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableControl_AlmacenVirtual.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Control_AlmacenVirtual' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableControl_AlmacenVirtual.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableControl_AlmacenVirtual.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableControl_AlmacenVirtual.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class Control_AlmacenVirtualRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As Control_AlmacenVirtualRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Control_AlmacenVirtualRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Control_AlmacenVirtualRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

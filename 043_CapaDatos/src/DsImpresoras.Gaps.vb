@@ -9,6 +9,7 @@ Partial Public Class DsImpresoras
     Inherits Global.System.Data.DataSet
 
     Private tableImpresoras As ImpresorasDataTable
+    Private tableImpresorasConsolaTPV As ImpresorasConsolaTPVDataTable
 
     Public Sub New()
         MyBase.New
@@ -29,6 +30,14 @@ Partial Public Class DsImpresoras
     Public ReadOnly Property Impresoras() As ImpresorasDataTable
         Get
             Return Me.tableImpresoras
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ImpresorasConsolaTPV() As ImpresorasConsolaTPVDataTable
+        Get
+            Return Me.tableImpresorasConsolaTPV
         End Get
     End Property
 
@@ -53,6 +62,12 @@ Partial Public Class DsImpresoras
         If (initTable = True) AndAlso (Not (Me.tableImpresoras) Is Nothing) Then
             Me.tableImpresoras.InitVars
         End If
+        Me.tableImpresorasConsolaTPV = CType(MyBase.Tables("ImpresorasConsolaTPV"),ImpresorasConsolaTPVDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableImpresorasConsolaTPV) Is Nothing) Then
+                Me.tableImpresorasConsolaTPV.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -63,6 +78,8 @@ Partial Public Class DsImpresoras
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableImpresoras = New ImpresorasDataTable()
         MyBase.Tables.Add(Me.tableImpresoras)
+        Me.tableImpresorasConsolaTPV = New ImpresorasConsolaTPVDataTable()
+        MyBase.Tables.Add(Me.tableImpresorasConsolaTPV)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -570,6 +587,379 @@ Partial Public Class DsImpresoras
             End Set
         End Property
 
+    End Class
+
+    Public Delegate Sub ImpresorasConsolaTPVRowChangeEventHandler(ByVal sender As Object, ByVal e As ImpresorasConsolaTPVRowChangeEvent)
+
+    Partial Public Class ImpresorasConsolaTPVDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ImpresorasConsolaTPVRow)
+        Private columnCodigoImpresora As Global.System.Data.DataColumn
+        Private columnDescripcion As Global.System.Data.DataColumn
+        Private columnAsignacionImpresora As Global.System.Data.DataColumn
+        Private columnEstado As Global.System.Data.DataColumn
+        Private columnCodigoSustitucion As Global.System.Data.DataColumn
+        Private columnImpresoraDelTPV As Global.System.Data.DataColumn
+        Private columnEstadoConexion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ImpresorasConsolaTPV"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoImpresoraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigoImpresora
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property AsignacionImpresoraColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAsignacionImpresora
+            End Get
+        End Property
+
+        Public ReadOnly Property EstadoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEstado
+            End Get
+        End Property
+
+        Public ReadOnly Property CodigoSustitucionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigoSustitucion
+            End Get
+        End Property
+
+        Public ReadOnly Property ImpresoraDelTPVColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImpresoraDelTPV
+            End Get
+        End Property
+
+        Public ReadOnly Property EstadoConexionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnEstadoConexion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ImpresorasConsolaTPVRow
+            Get
+                Return CType(Me.Rows(index),ImpresorasConsolaTPVRow)
+            End Get
+        End Property
+
+        Public Event ImpresorasConsolaTPVRowChanging As ImpresorasConsolaTPVRowChangeEventHandler
+
+        Public Event ImpresorasConsolaTPVRowChanged As ImpresorasConsolaTPVRowChangeEventHandler
+
+        Public Event ImpresorasConsolaTPVRowDeleting As ImpresorasConsolaTPVRowChangeEventHandler
+
+        Public Event ImpresorasConsolaTPVRowDeleted As ImpresorasConsolaTPVRowChangeEventHandler
+
+        Public Overloads Sub AddImpresorasConsolaTPVRow(ByVal row As ImpresorasConsolaTPVRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddImpresorasConsolaTPVRow(ByVal CodigoImpresora As Decimal, ByVal Descripcion As String, ByVal AsignacionImpresora As String, ByVal Estado As Decimal, ByVal CodigoSustitucion As Decimal, ByVal ImpresoraDelTPV As Boolean, ByVal EstadoConexion As Decimal) As ImpresorasConsolaTPVRow
+            Dim rowImpresorasConsolaTPVRow As ImpresorasConsolaTPVRow = CType(Me.NewRow,ImpresorasConsolaTPVRow)
+            Dim columnValuesArray() As Object = New Object() {CodigoImpresora, Descripcion, AsignacionImpresora, Estado, CodigoSustitucion, ImpresoraDelTPV, EstadoConexion}
+            rowImpresorasConsolaTPVRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowImpresorasConsolaTPVRow)
+            Return rowImpresorasConsolaTPVRow
+        End Function
+
+        Public Function FindByCodigoImpresora(ByVal CodigoImpresora As Decimal) As ImpresorasConsolaTPVRow
+            Return CType(Me.Rows.Find(New Object() {CodigoImpresora}),ImpresorasConsolaTPVRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ImpresorasConsolaTPVDataTable = CType(MyBase.Clone,ImpresorasConsolaTPVDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ImpresorasConsolaTPVDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigoImpresora = MyBase.Columns("CodigoImpresora")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnAsignacionImpresora = MyBase.Columns("AsignacionImpresora")
+            Me.columnEstado = MyBase.Columns("Estado")
+            Me.columnCodigoSustitucion = MyBase.Columns("CodigoSustitucion")
+            Me.columnImpresoraDelTPV = MyBase.Columns("ImpresoraDelTPV")
+            Me.columnEstadoConexion = MyBase.Columns("EstadoConexion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigoImpresora = New Global.System.Data.DataColumn("CodigoImpresora", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoImpresora)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnAsignacionImpresora = New Global.System.Data.DataColumn("AsignacionImpresora", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAsignacionImpresora)
+            Me.columnEstado = New Global.System.Data.DataColumn("Estado", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEstado)
+            Me.columnCodigoSustitucion = New Global.System.Data.DataColumn("CodigoSustitucion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoSustitucion)
+            Me.columnImpresoraDelTPV = New Global.System.Data.DataColumn("ImpresoraDelTPV", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImpresoraDelTPV)
+            Me.columnEstadoConexion = New Global.System.Data.DataColumn("EstadoConexion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnEstadoConexion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigoImpresora}, true))
+            Me.columnCodigoImpresora.AllowDBNull = false
+        End Sub
+
+        Public Function NewImpresorasConsolaTPVRow() As ImpresorasConsolaTPVRow
+            Return CType(Me.NewRow,ImpresorasConsolaTPVRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ImpresorasConsolaTPVRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ImpresorasConsolaTPVRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ImpresorasConsolaTPVRowChanged(Me, New ImpresorasConsolaTPVRowChangeEvent(CType(e.Row,ImpresorasConsolaTPVRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ImpresorasConsolaTPVRowChanging(Me, New ImpresorasConsolaTPVRowChangeEvent(CType(e.Row,ImpresorasConsolaTPVRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ImpresorasConsolaTPVRowDeleted(Me, New ImpresorasConsolaTPVRowChangeEvent(CType(e.Row,ImpresorasConsolaTPVRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ImpresorasConsolaTPVRowDeleting(Me, New ImpresorasConsolaTPVRowChangeEvent(CType(e.Row,ImpresorasConsolaTPVRow), e.Action))
+        End Sub
+
+        Public Sub RemoveImpresorasConsolaTPVRow(ByVal row As ImpresorasConsolaTPVRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class ImpresorasConsolaTPVRow
+        Inherits Global.System.Data.DataRow
+        Private tableImpresorasConsolaTPV As ImpresorasConsolaTPVDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableImpresorasConsolaTPV = CType(Me.Table,ImpresorasConsolaTPVDataTable)
+        End Sub
+
+        Public Property CodigoImpresora() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableImpresorasConsolaTPV.CodigoImpresoraColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoImpresora' in table 'ImpresorasConsolaTPV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImpresorasConsolaTPV.CodigoImpresoraColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoImpresoraNull() As Boolean
+            Return Me.IsNull(Me.tableImpresorasConsolaTPV.CodigoImpresoraColumn)
+        End Function
+
+        Public Sub SetCodigoImpresoraNull()
+            Me(Me.tableImpresorasConsolaTPV.CodigoImpresoraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableImpresorasConsolaTPV.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'ImpresorasConsolaTPV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImpresorasConsolaTPV.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableImpresorasConsolaTPV.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableImpresorasConsolaTPV.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property AsignacionImpresora() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableImpresorasConsolaTPV.AsignacionImpresoraColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AsignacionImpresora' in table 'ImpresorasConsolaTPV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImpresorasConsolaTPV.AsignacionImpresoraColumn) = value
+            End Set
+        End Property
+
+        Public Function IsAsignacionImpresoraNull() As Boolean
+            Return Me.IsNull(Me.tableImpresorasConsolaTPV.AsignacionImpresoraColumn)
+        End Function
+
+        Public Sub SetAsignacionImpresoraNull()
+            Me(Me.tableImpresorasConsolaTPV.AsignacionImpresoraColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Estado() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableImpresorasConsolaTPV.EstadoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Estado' in table 'ImpresorasConsolaTPV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImpresorasConsolaTPV.EstadoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsEstadoNull() As Boolean
+            Return Me.IsNull(Me.tableImpresorasConsolaTPV.EstadoColumn)
+        End Function
+
+        Public Sub SetEstadoNull()
+            Me(Me.tableImpresorasConsolaTPV.EstadoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property CodigoSustitucion() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableImpresorasConsolaTPV.CodigoSustitucionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoSustitucion' in table 'ImpresorasConsolaTPV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImpresorasConsolaTPV.CodigoSustitucionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigoSustitucionNull() As Boolean
+            Return Me.IsNull(Me.tableImpresorasConsolaTPV.CodigoSustitucionColumn)
+        End Function
+
+        Public Sub SetCodigoSustitucionNull()
+            Me(Me.tableImpresorasConsolaTPV.CodigoSustitucionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property ImpresoraDelTPV() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableImpresorasConsolaTPV.ImpresoraDelTPVColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ImpresoraDelTPV' in table 'ImpresorasConsolaTPV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImpresorasConsolaTPV.ImpresoraDelTPVColumn) = value
+            End Set
+        End Property
+
+        Public Function IsImpresoraDelTPVNull() As Boolean
+            Return Me.IsNull(Me.tableImpresorasConsolaTPV.ImpresoraDelTPVColumn)
+        End Function
+
+        Public Sub SetImpresoraDelTPVNull()
+            Me(Me.tableImpresorasConsolaTPV.ImpresoraDelTPVColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property EstadoConexion() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableImpresorasConsolaTPV.EstadoConexionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EstadoConexion' in table 'ImpresorasConsolaTPV' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableImpresorasConsolaTPV.EstadoConexionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsEstadoConexionNull() As Boolean
+            Return Me.IsNull(Me.tableImpresorasConsolaTPV.EstadoConexionColumn)
+        End Function
+
+        Public Sub SetEstadoConexionNull()
+            Me(Me.tableImpresorasConsolaTPV.EstadoConexionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class ImpresorasConsolaTPVRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As ImpresorasConsolaTPVRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ImpresorasConsolaTPVRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ImpresorasConsolaTPVRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
     End Class
 
 End Class

@@ -9,6 +9,7 @@ Partial Public Class DsJalsavelnda
     Inherits Global.System.Data.DataSet
 
     Private tableJalsavelnda_Mensajes As Jalsavelnda_MensajesDataTable
+    Private tableSesionesAbiertas As SesionesAbiertasDataTable
 
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
@@ -26,6 +27,14 @@ Partial Public Class DsJalsavelnda
     Public ReadOnly Property Jalsavelnda_Mensajes() As Jalsavelnda_MensajesDataTable
         Get
             Return Me.tableJalsavelnda_Mensajes
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property SesionesAbiertas() As SesionesAbiertasDataTable
+        Get
+            Return Me.tableSesionesAbiertas
         End Get
     End Property
 
@@ -74,6 +83,12 @@ Partial Public Class DsJalsavelnda
                 Me.tableJalsavelnda_Mensajes.InitVars
             End If
         End If
+        Me.tableSesionesAbiertas = CType(MyBase.Tables("SesionesAbiertas"),SesionesAbiertasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableSesionesAbiertas) Is Nothing) Then
+                Me.tableSesionesAbiertas.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsJalsavelnda
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableJalsavelnda_Mensajes = New Jalsavelnda_MensajesDataTable()
         MyBase.Tables.Add(Me.tableJalsavelnda_Mensajes)
+        Me.tableSesionesAbiertas = New SesionesAbiertasDataTable()
+        MyBase.Tables.Add(Me.tableSesionesAbiertas)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -408,4 +425,253 @@ Partial Public Class DsJalsavelnda
             End Get
         End Property
     End Class
+    Public Delegate Sub SesionesAbiertasRowChangeEventHandler(ByVal sender As Object, ByVal e As SesionesAbiertasRowChangeEvent)
+
+    Partial Public Class SesionesAbiertasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of SesionesAbiertasRow)
+        Private columnIdSesion As Global.System.Data.DataColumn
+        Private columnTerminal As Global.System.Data.DataColumn
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "SesionesAbiertas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property IdSesionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIdSesion
+            End Get
+        End Property
+
+        Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As SesionesAbiertasRow
+            Get
+                Return CType(Me.Rows(index),SesionesAbiertasRow)
+            End Get
+        End Property
+
+        Public Event SesionesAbiertasRowChanging As SesionesAbiertasRowChangeEventHandler
+
+        Public Event SesionesAbiertasRowChanged As SesionesAbiertasRowChangeEventHandler
+
+        Public Event SesionesAbiertasRowDeleting As SesionesAbiertasRowChangeEventHandler
+
+        Public Event SesionesAbiertasRowDeleted As SesionesAbiertasRowChangeEventHandler
+
+        Public Overloads Sub AddSesionesAbiertasRow(ByVal row As SesionesAbiertasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddSesionesAbiertasRow(ByVal IdSesion As String, ByVal Terminal As Decimal, ByVal Fecha As Date) As SesionesAbiertasRow
+            Dim rowSesionesAbiertasRow As SesionesAbiertasRow = CType(Me.NewRow,SesionesAbiertasRow)
+            Dim columnValuesArray() As Object = New Object() {IdSesion, Terminal, Fecha}
+            rowSesionesAbiertasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowSesionesAbiertasRow)
+            Return rowSesionesAbiertasRow
+        End Function
+
+        Public Function FindByIdSesion(ByVal IdSesion As String) As SesionesAbiertasRow
+            Return CType(Me.Rows.Find(New Object() {IdSesion}),SesionesAbiertasRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As SesionesAbiertasDataTable = CType(MyBase.Clone,SesionesAbiertasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New SesionesAbiertasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnIdSesion = MyBase.Columns("IdSesion")
+            Me.columnTerminal = MyBase.Columns("Terminal")
+            Me.columnFecha = MyBase.Columns("Fecha")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnIdSesion = New Global.System.Data.DataColumn("IdSesion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIdSesion)
+            Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTerminal)
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnIdSesion}, true))
+            Me.columnIdSesion.AllowDBNull = false
+        End Sub
+
+        Public Function NewSesionesAbiertasRow() As SesionesAbiertasRow
+            Return CType(Me.NewRow,SesionesAbiertasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New SesionesAbiertasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(SesionesAbiertasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent SesionesAbiertasRowChanged(Me, New SesionesAbiertasRowChangeEvent(CType(e.Row,SesionesAbiertasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent SesionesAbiertasRowChanging(Me, New SesionesAbiertasRowChangeEvent(CType(e.Row,SesionesAbiertasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent SesionesAbiertasRowDeleted(Me, New SesionesAbiertasRowChangeEvent(CType(e.Row,SesionesAbiertasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent SesionesAbiertasRowDeleting(Me, New SesionesAbiertasRowChangeEvent(CType(e.Row,SesionesAbiertasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveSesionesAbiertasRow(ByVal row As SesionesAbiertasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class SesionesAbiertasRow
+        Inherits Global.System.Data.DataRow
+        Private tableSesionesAbiertas As SesionesAbiertasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableSesionesAbiertas = CType(Me.Table,SesionesAbiertasDataTable)
+        End Sub
+
+        Public Property IdSesion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableSesionesAbiertas.IdSesionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IdSesion' in table 'SesionesAbiertas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSesionesAbiertas.IdSesionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsIdSesionNull() As Boolean
+            Return Me.IsNull(Me.tableSesionesAbiertas.IdSesionColumn)
+        End Function
+
+        Public Sub SetIdSesionNull()
+            Me(Me.tableSesionesAbiertas.IdSesionColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Terminal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableSesionesAbiertas.TerminalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal' in table 'SesionesAbiertas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSesionesAbiertas.TerminalColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTerminalNull() As Boolean
+            Return Me.IsNull(Me.tableSesionesAbiertas.TerminalColumn)
+        End Function
+
+        Public Sub SetTerminalNull()
+            Me(Me.tableSesionesAbiertas.TerminalColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableSesionesAbiertas.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'SesionesAbiertas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableSesionesAbiertas.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechaNull() As Boolean
+            Return Me.IsNull(Me.tableSesionesAbiertas.FechaColumn)
+        End Function
+
+        Public Sub SetFechaNull()
+            Me(Me.tableSesionesAbiertas.FechaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class SesionesAbiertasRowChangeEvent
+        Inherits Global.System.EventArgs
+        Private eventRow As SesionesAbiertasRow
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As SesionesAbiertasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As SesionesAbiertasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
