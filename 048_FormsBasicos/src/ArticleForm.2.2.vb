@@ -1,4 +1,3 @@
-<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class ArticleForm
     Inherits CapaUtil.zFormBase
     Implements IDesignedForm

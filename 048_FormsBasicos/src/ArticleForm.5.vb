@@ -2,7 +2,6 @@ Imports CapaUtil
 Imports Infragistics.Win.UltraWinGrid
 Imports Traducs.Traducs
 
-<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class ArticleForm
     Inherits CapaUtil.zFormBase
     Implements IDesignedForm

@@ -5,7 +5,6 @@ Partial Public Class ArticleForm
     'Requerido por el Diseñador de Windows Forms
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _mainTabControl As Infragistics.Win.UltraWinTabControl.UltraTabControl
     Friend WithEvents _sharedControlsTabPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents _mainPanel As System.Windows.Forms.Panel
     Friend WithEvents _codeSearchButton As CapaUtil.TellaNoBotonBuscador
@@ -76,11 +75,6 @@ Partial Public Class ArticleForm
     Friend WithEvents _tabPageSeventeen As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _gridTwentyTwo As CapaUtil.TellaNoGrid
     Friend WithEvents _pointsCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _label23 As System.Windows.Forms.Label
-    Friend WithEvents _label22 As System.Windows.Forms.Label
-    Friend WithEvents _label21 As System.Windows.Forms.Label
-    Friend WithEvents _label10 As System.Windows.Forms.Label
-    Friend WithEvents _label7 As System.Windows.Forms.Label
     Friend WithEvents _extraLabelOne As System.Windows.Forms.Label
     Friend WithEvents _extraLabelTwo As System.Windows.Forms.Label
     Friend WithEvents _extraLabelThree As System.Windows.Forms.Label
@@ -106,7 +100,6 @@ Partial Public Class ArticleForm
     Friend WithEvents _extraLabelTwentyOne As System.Windows.Forms.Label
     Friend WithEvents _extraLabelTwentyTwo As System.Windows.Forms.Label
     Friend WithEvents _extraGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _textEditorOne As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _searchButtonOne As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _searchButtonTwo As CapaUtil.TellaNoBotonBuscador
@@ -209,7 +202,6 @@ Partial Public Class ArticleForm
     Friend WithEvents _extraLabelThirtyFour As System.Windows.Forms.Label
     Friend WithEvents _subLinesDocumentsCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _gridSixtyNine As CapaUtil.TellaNoGrid
-    Friend WithEvents _label1 As System.Windows.Forms.Label
     Friend WithEvents _searchButtonSeventy As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _searchButtonSeventyOne As CapaUtil.TellaNoBotonBuscador
 

@@ -16,8 +16,6 @@ Partial Class ArticleForm2
     ''' Controls placed on the shared page appear on every tab, not just one.
     ''' </summary>
     Friend WithEvents _sharedTabPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
-    Friend WithEvents _firstTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _secondTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _thirdTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _leftCheckList As System.Windows.Forms.CheckedListBox
     Friend WithEvents _firstButton As CapaUtil.TellaNoBotonSinFoco
@@ -46,14 +44,12 @@ Partial Class ArticleForm2
     Friend WithEvents _eleventhButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _twelfthButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _fourthLabel As System.Windows.Forms.Label
-    Friend WithEvents _captionLabel As System.Windows.Forms.Label
     Friend WithEvents _firstCheckEditor As Infragistics.Win.UltraWinEditors.UltraCheckEditor
     Friend WithEvents _secondCheckEditor As Infragistics.Win.UltraWinEditors.UltraCheckEditor
     Friend WithEvents _thirdCheckEditor As Infragistics.Win.UltraWinEditors.UltraCheckEditor
     Friend WithEvents _thirteenthButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _fourteenthButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _secondPanel As System.Windows.Forms.Panel
-    Friend WithEvents _optionSet As Infragistics.Win.UltraWinEditors.UltraOptionSet
     Friend WithEvents _fifteenthButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _sixteenthButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _firstPanel As System.Windows.Forms.Panel
@@ -68,12 +64,9 @@ Partial Class ArticleForm2
     Friend WithEvents _sixthNumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _seventhNumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _eighthNumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _labelFormatter As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _formatLabel As System.Windows.Forms.Label
     Friend WithEvents _twentiethButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _twentyFirstButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _fourthCheckEditor As Infragistics.Win.UltraWinEditors.UltraCheckEditor
-    Friend WithEvents _optionsGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _firstOptionEditor As CapaUtil.TellaNoEditorOption
     Friend WithEvents _optionLabel As Label
     ''' <summary>

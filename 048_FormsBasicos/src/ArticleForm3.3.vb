@@ -1,4 +1,3 @@
-<Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Class ArticleForm3
     Inherits CapaUtil.zFormBase
     Implements IArticleOfferFormTranslatable

@@ -1,4 +1,3 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class ArticleForm3
     Inherits CapaUtil.zFormBase
     Implements IArticleOfferFormTranslatable

@@ -10,7 +10,6 @@ Partial Class ArticleOffersForm
     Friend WithEvents _articleBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _profileDataSet As CapaDatos.DsArticulosPerfiles
     Friend WithEvents _descriptionEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _descriptionLabel As System.Windows.Forms.Label
     Friend WithEvents _articleCodeLabel As System.Windows.Forms.Label
     Friend WithEvents _tabControl As CapaUtil.TellaNoPestanya
     Friend WithEvents _sharedControlsTabPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
@@ -326,7 +325,6 @@ Partial Class ArticleOffersForm
     Friend WithEvents _price2DiscountLabel As System.Windows.Forms.Label
     Friend WithEvents _price1DiscountLabel As System.Windows.Forms.Label
     Friend WithEvents _discountAssociatedLabel As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _discountSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _caption19Label As System.Windows.Forms.Label
     Friend WithEvents _extraNumeric10Editor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _visibleInPosCheck As CapaUtil.TellaNoEditorCheck
@@ -371,7 +369,6 @@ Partial Class ArticleOffersForm
     Friend WithEvents _caption20Label As System.Windows.Forms.Label
     Friend WithEvents _suggestionCodeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _suggestionAssociatedLabel As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _suggestionSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _offer5Group As System.Windows.Forms.GroupBox
     Friend WithEvents _offer5Label1 As System.Windows.Forms.Label
     Friend WithEvents _offer5Label2 As System.Windows.Forms.Label
@@ -437,11 +434,9 @@ Partial Class ArticleOffersForm
     Friend WithEvents _offer2DepartmentGiftEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _hosTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _hosOffersGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents _hosOfferOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _hosLabel As System.Windows.Forms.Label
     Friend WithEvents _hosDetailsGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _hosAssociatedLabel As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _hosSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _hosOffer2DepartmentGiftLabel As System.Windows.Forms.Label
     Friend WithEvents _hosNumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _caption29Label As System.Windows.Forms.Label
@@ -453,11 +448,8 @@ Partial Class ArticleOffersForm
     Friend WithEvents _hosOffer2EveryUnitsLabel As System.Windows.Forms.Label
     Friend WithEvents _hosNumericEditor3 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _notSellAsInvitationCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _vatRegimeGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _forcedVatRegimeLabel As System.Windows.Forms.Label
-    Friend WithEvents _vatRegimeCombo As CapaUtil.TellaNoEditorCombo
     Friend WithEvents _productServiceOption As CapaUtil.TellaNoEditorOption
-    Friend WithEvents _vatRegimeSecondGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _secondForcedVatRegimeLabel As System.Windows.Forms.Label
     Friend WithEvents _secondVatRegimeCombo As CapaUtil.TellaNoEditorCombo
     Friend WithEvents _secondProductOption As CapaUtil.TellaNoEditorOption

@@ -33,10 +33,7 @@ Partial Class ClientEditForm
     Friend WithEvents _fiscalNameLabel As System.Windows.Forms.Label
     Friend WithEvents _fiscalNameEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _codeLabel As System.Windows.Forms.Label
-    Friend WithEvents _searchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _codeSearchButton As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _maintenanceButton As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _creditTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _creditGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _totalPendingCredit As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _pendingInvoiceAmount As CapaUtil.TellaNoLabelFormat
@@ -54,7 +51,6 @@ Partial Class ClientEditForm
     Friend WithEvents _balanceFormat As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _toolStrip As CapaUtil.TellaNoToolStrip
     Friend WithEvents _toolStripAction As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _bankTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _bankGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _bankEmailEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _bankPhoneEditor As CapaUtil.TellaNoEditorTexto
@@ -77,38 +73,25 @@ Partial Class ClientEditForm
     Friend WithEvents _nifWarningLabel As CapaUtil.TellaNoLabelParpadeo
     Friend WithEvents _collectedDeliveryNotesAmount As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _collectedDeliveryNotesLabel As System.Windows.Forms.Label
-    Friend WithEvents _label3 As System.Windows.Forms.Label
-    Friend WithEvents _label15 As System.Windows.Forms.Label
-    Friend WithEvents _label21 As System.Windows.Forms.Label
-    Friend WithEvents _label22 As System.Windows.Forms.Label
     Friend WithEvents _ibanStartEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _label10 As System.Windows.Forms.Label
     Friend WithEvents _sepaPreviousAccountEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _sepaAuxEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _sepaStatusOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _sepaNotifyAccountChangeCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _sepaBicEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _sepaCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _sepaCountryCodeEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _label14 As System.Windows.Forms.Label
     Friend WithEvents _sepaReferenceEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _sepaMandateDateEditor As CapaUtil.TellaNoEditorFecha
-    Friend WithEvents _label13 As System.Windows.Forms.Label
-    Friend WithEvents _label12 As System.Windows.Forms.Label
     Friend WithEvents _sepaEnabledCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _toolStripSecondaryButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _noSendDocumentationEmailCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _label20 As System.Windows.Forms.Label
     Friend WithEvents _taxDocumentTypeCombo As CapaUtil.TellaNoEditorCombo
-    Friend WithEvents _label7 As System.Windows.Forms.Label
     Friend WithEvents _residenceCountryCombo As CapaUtil.TellaNoEditorCombo
     Friend WithEvents _emailLabel As System.Windows.Forms.Label
     Friend WithEvents _emailEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _contactTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _contactGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents _label29 As System.Windows.Forms.Label
     Friend WithEvents _customerAlternateCodeEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _localPrepaidCardIdEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _prepaidLabel As System.Windows.Forms.Label
@@ -117,13 +100,10 @@ Partial Class ClientEditForm
     Friend WithEvents _associatedLabel1 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _statusLabel As System.Windows.Forms.Label
     Friend WithEvents _sendPromotionalEmailCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _label2 As System.Windows.Forms.Label
     Friend WithEvents _associatedLabel2 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _maintenanceButton2 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton2 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _issueDateLabel As System.Windows.Forms.Label
     Friend WithEvents _issueDateEditor As CapaUtil.TellaNoEditorFecha
-    Friend WithEvents _label1 As System.Windows.Forms.Label
     Friend WithEvents _accountPgcEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _regularClientCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _applyTariffOnSaleCheck As CapaUtil.TellaNoEditorCheck
@@ -134,18 +114,14 @@ Partial Class ClientEditForm
     Friend WithEvents _notesLabel As System.Windows.Forms.Label
     Friend WithEvents _notesEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _cardExpiryDateEditor As CapaUtil.TellaNoEditorFecha
-    Friend WithEvents _label6 As System.Windows.Forms.Label
-    Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _inactiveReasonEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _inactiveClientCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _profileSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _profileAssociatedLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _extraLabel As System.Windows.Forms.Label
     Friend WithEvents _extraNumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _label25 As System.Windows.Forms.Label
     Friend WithEvents _birthDateEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _toolStripButtonTwo As System.Windows.Forms.ToolStripButton
     Friend WithEvents _customerTypeEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _fullLegalNameEditor As CapaUtil.TellaNoEditorTexto
 End Class

@@ -14,7 +14,6 @@ Partial Public Class ClientSearchForm
     Friend WithEvents _firstButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _topPanel As System.Windows.Forms.Panel
     Friend WithEvents _textEditor As Infragistics.Win.UltraWinEditors.UltraTextEditor
-    Friend WithEvents _touchKeyboard As CapaUtil.zTecladoTactil
     Friend WithEvents _bottomPanel As System.Windows.Forms.Panel
     Friend WithEvents _secondLabel As System.Windows.Forms.Label
     Friend WithEvents _secondButton As CapaUtil.TellaNoBotonSinFoco
@@ -36,7 +35,6 @@ Partial Public Class ClientSearchForm
     Friend WithEvents _ninthLabel As System.Windows.Forms.Label
     Friend WithEvents _startDateEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _eleventhLabel As System.Windows.Forms.Label
-    Friend WithEvents _dateEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _timeLabel As System.Windows.Forms.Label
     Friend WithEvents _thirteenthLabel As System.Windows.Forms.Label
     Friend WithEvents _fourteenthLabel As System.Windows.Forms.Label
@@ -54,15 +52,12 @@ Partial Public Class ClientSearchForm
     Friend WithEvents _clickButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelFormatter As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sixthLabel As System.Windows.Forms.Label
-    Friend WithEvents _clickButton2 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelFormatter2 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _noFocusButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _fifteenthLabel As System.Windows.Forms.Label
-    Friend WithEvents _clickButton3 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelFormatter3 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _dataGrid As CapaUtil.TellaNoGrid
     Friend WithEvents _clientsBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _clientsDataSet As CapaDatos.DsClientes
     Friend WithEvents _sixteenthLabel As System.Windows.Forms.Label
     Friend WithEvents _twentyFirstLabel As System.Windows.Forms.Label
     Friend WithEvents _twentySecondLabel As System.Windows.Forms.Label
@@ -86,10 +81,8 @@ Partial Public Class ClientSearchForm
     Friend WithEvents _labelFormatter7 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _secondDataGrid As CapaUtil.TellaNoGrid
     Friend WithEvents _secondBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _clientsSdoDataSet As CapaDatos.DsClientesSDO
     Friend WithEvents _seventhNoFocusButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _twentyFifthLabel As System.Windows.Forms.Label
-    Friend WithEvents _clickButton4 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelFormatter8 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _lowerPanel As System.Windows.Forms.Panel
     Friend WithEvents _eighthNoFocusButton As CapaUtil.TellaNoBotonSinFoco
@@ -109,7 +102,6 @@ Partial Public Class ClientSearchForm
     Friend WithEvents _bottomRightPanel As System.Windows.Forms.Panel
     Friend WithEvents _thirdDataGrid As CapaUtil.TellaNoGrid
     Friend WithEvents _thirdBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _planningDataSet As CapaDatos.DsPlanning
 
     ''' <summary>
     ''' A class-level Dim is Private, and this row is Nothing until something assigns it. Any member

@@ -26,7 +26,6 @@ Partial Public Class ConfigurationForm
     ''' this order, decides the order in which the tabs appear.
     ''' </summary>
     Friend WithEvents _tabPageOne As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _generalParamsDataSet As CapaDatos.DsParamGenerales
     Friend WithEvents _bindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _codeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _tabPageTwo As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -35,7 +34,6 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _departmentSalesCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _plusEmployeesCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _abcPlusCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _label1 As System.Windows.Forms.Label
     Friend WithEvents _plusDepartmentsGeneralCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _plusDepartmentsStaffCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _plusGeneralCheck As CapaUtil.TellaNoEditorCheck
@@ -182,7 +180,6 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _groupBoxSeventeen As System.Windows.Forms.GroupBox
     Friend WithEvents _saleUnitDecimalsEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _salePriceDecimalsEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _label2 As System.Windows.Forms.Label
     Friend WithEvents _groupBoxEighteen As System.Windows.Forms.GroupBox
     Friend WithEvents _voucherNumberingCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _defaultInvoiceSeriesEditor As CapaUtil.TellaNoEditorTexto
@@ -194,7 +191,6 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _searchButton4 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel4 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _defaultPurchaseSeriesEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _defaultInvoiceSeriesLabel As System.Windows.Forms.Label
     Friend WithEvents _tabPageEight As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -323,7 +319,6 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _button7 As System.Windows.Forms.Button
     Friend WithEvents _button8 As System.Windows.Forms.Button
     Friend WithEvents _groupBoxTwentyFour As System.Windows.Forms.GroupBox
-    Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _consumptionsOptionCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _consumptionsNumberLabelFormat As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _countersButton As CapaUtil.TellaNoBotonMto
@@ -360,22 +355,13 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _featureCheck132 As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _drawerPrinterLabel As System.Windows.Forms.Label
     Friend WithEvents _reportsPrinterLabel As System.Windows.Forms.Label
-    Friend WithEvents _label6 As System.Windows.Forms.Label
-    Friend WithEvents _label7 As System.Windows.Forms.Label
     Friend WithEvents _closeDayNoShiftLabel As System.Windows.Forms.Label
     Friend WithEvents _closeDayWithShiftLabel As System.Windows.Forms.Label
-    Friend WithEvents _label8 As System.Windows.Forms.Label
-    Friend WithEvents _label9 As System.Windows.Forms.Label
-    Friend WithEvents _label10 As System.Windows.Forms.Label
-    Friend WithEvents _label11 As System.Windows.Forms.Label
-    Friend WithEvents _label12 As System.Windows.Forms.Label
     Friend WithEvents _fastFoodHalfPriceLabel As System.Windows.Forms.Label
     Friend WithEvents _previousTableOpenTimeLabel As System.Windows.Forms.Label
-    Friend WithEvents _label13 As System.Windows.Forms.Label
     Friend WithEvents _groupingThreeLabel As System.Windows.Forms.Label
     Friend WithEvents _groupingTwoLabel As System.Windows.Forms.Label
     Friend WithEvents _groupingOneLabel As System.Windows.Forms.Label
-    Friend WithEvents _label14 As System.Windows.Forms.Label
     Friend WithEvents _kitchenDigitsLabel As System.Windows.Forms.Label
     Friend WithEvents _orderDeliveryAccountLabel As System.Windows.Forms.Label
     Friend WithEvents _offerDiscountLabel As System.Windows.Forms.Label
@@ -383,11 +369,7 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _offerTypeSdoLabel As System.Windows.Forms.Label
     Friend WithEvents _sdoOrderNumberLabel As System.Windows.Forms.Label
     Friend WithEvents _shortTaxNameLabel As System.Windows.Forms.Label
-    Friend WithEvents _label15 As System.Windows.Forms.Label
-    Friend WithEvents _label16 As System.Windows.Forms.Label
-    Friend WithEvents _label17 As System.Windows.Forms.Label
     Friend WithEvents _centralClosingPrinterLabel As System.Windows.Forms.Label
-    Friend WithEvents _label18 As System.Windows.Forms.Label
     ''' <summary>
     ''' Label4 is Private and has no WithEvents, unlike the Friend WithEvents fields around it. No
     ''' Handles clause can name it, and no other class in the assembly can reach it. Handling one of
@@ -426,11 +408,8 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _priceLookupTwo As ImageSelector
     Friend WithEvents _priceLookupThree As ImageSelector
     Friend WithEvents _priceLookupFour As ImageSelector
-    Friend WithEvents _label19 As System.Windows.Forms.Label
     Friend WithEvents _languageFourDescriptionLabel As System.Windows.Forms.Label
-    Friend WithEvents _label20 As System.Windows.Forms.Label
     Friend WithEvents _languageThreeDescriptionLabel As System.Windows.Forms.Label
-    Friend WithEvents _label21 As System.Windows.Forms.Label
     Friend WithEvents _languageTwoDescriptionLabel As System.Windows.Forms.Label
     Friend WithEvents _label22 As System.Windows.Forms.Label
     Friend WithEvents _languageOneDescriptionLabel As System.Windows.Forms.Label

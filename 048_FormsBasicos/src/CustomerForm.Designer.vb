@@ -44,9 +44,6 @@ Partial Class CustomerForm
     Friend WithEvents _registrationDateEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _toolStrip As CapaUtil.TellaNoToolStrip
     Friend WithEvents _toolStripActionButton As System.Windows.Forms.ToolStripButton
-    Friend WithEvents _maintenanceButton As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _headingLabelTwo As System.Windows.Forms.Label
     Friend WithEvents _sendAdvertisingEmailCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _tabPageOptions As Infragistics.Win.UltraWinTabControl.UltraTabPageControl

@@ -12,39 +12,14 @@ Partial Public Class DocumentForm
     ''' handlers to it, and setting a field to Nothing detaches them.
     ''' </summary>
     Friend WithEvents _mainPanel As System.Windows.Forms.Panel
-    Friend WithEvents _firstClickButton As TellaNoBotonClick
-    Friend WithEvents _secondClickButton As TellaNoBotonClick
-    Friend WithEvents _firstLabelFormat As TellaNoLabelFormat
-    Friend WithEvents _label5 As System.Windows.Forms.Label
-    Friend WithEvents _secondLabelFormat As TellaNoLabelFormat
     Friend WithEvents _titleLabel As System.Windows.Forms.Label
-    Friend WithEvents _documentsDataSet As CapaDatos.DsDocumentos
-    Friend WithEvents _documentsBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _pagesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _firstNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _secondNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _thirdNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _fourthNoFocusButton As TellaNoBotonSinFoco
     Friend WithEvents _buttonPanel As System.Windows.Forms.Panel
-    Friend WithEvents _fifthNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _sixthNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _seventhNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _eighthNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _label2 As System.Windows.Forms.Label
     Friend WithEvents _firstGrid As TellaNoGrid
     Friend WithEvents _secondGrid As TellaNoGrid
-    Friend WithEvents _ninthNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _tenthNoFocusButton As TellaNoBotonSinFoco
     Friend WithEvents _optionSet As Infragistics.Win.UltraWinEditors.UltraOptionSet
-    Friend WithEvents _thirdClickButton As TellaNoBotonClick
     Friend WithEvents _pictureBox As System.Windows.Forms.PictureBox
-    Friend WithEvents _fourthClickButton As TellaNoBotonClick
-    Friend WithEvents _thirdLabelFormat As TellaNoLabelFormat
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _photoBinding As TellaNoPictureBinding
-    Friend WithEvents _eleventhNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _twelfthNoFocusButton As TellaNoBotonSinFoco
-    Friend WithEvents _footerPanel As System.Windows.Forms.Panel
     Friend WithEvents _actionPanel As System.Windows.Forms.Panel
 
     ''' <summary>

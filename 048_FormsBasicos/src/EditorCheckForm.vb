@@ -42,7 +42,6 @@ Partial Public Class EditorCheckForm
     ''' source or the data set, or renaming either of them, stops compilation of any handler that
     ''' refers to them by name. The same holds for every control field here.
     ''' </summary>
-    Friend WithEvents _reportBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _reportDataSet As CapaDatos.DsInformesAutomaticos
     Friend WithEvents _section1Check02 As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _section1Check03 As CapaUtil.TellaNoEditorCheck

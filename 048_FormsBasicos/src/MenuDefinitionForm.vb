@@ -12,10 +12,8 @@ Partial Public Class MenuDefinitionForm
     ''' kept to the old instance no longer reaches the handlers.
     ''' </summary>
     Friend WithEvents _menuDefinitionData As CapaDatos.DsDefinicionMenu
-    Friend WithEvents _menuBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _numericEditor1 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _descriptionTextEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _checkEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _numericEditor2 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _numericEditor3 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _level1Editor As CapaUtil.TellaNoEditorNumerico
@@ -25,16 +23,6 @@ Partial Public Class MenuDefinitionForm
     Friend WithEvents _numericEditor7 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _numericEditor8 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _numericEditor9 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor10 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor11 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor12 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor13 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor14 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor15 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor16 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor17 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor18 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor19 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _gridBindingSource As System.Windows.Forms.BindingSource
     ''' <summary>
     ''' There is one maintenance and search button pair for each of the nine dish levels. Keep this
@@ -95,7 +83,6 @@ Partial Public Class MenuDefinitionForm
     Friend WithEvents _codeSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _pluContainer1 As CapaUtil.zContenedorPLUs
     Friend WithEvents _pluContainer2 As CapaUtil.zContenedorPLUs
-    Friend WithEvents _calculator As CapaUtil.zCalculadora
     ''' <summary>
     ''' There is one grid per dish level, numbered 1 to 9 like the selectors and buttons.
     ''' </summary>
@@ -175,7 +162,6 @@ Partial Public Class MenuDefinitionForm
     ''' This option sets how orders for this menu are sent to the kitchen.
     ''' </summary>
     Friend WithEvents _kitchenSendModeOption As CapaUtil.TellaNoEditorOption
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _fieldLabel2 As System.Windows.Forms.Label
     Friend WithEvents _fieldLabel3 As System.Windows.Forms.Label
     Friend WithEvents _fieldLabel4 As System.Windows.Forms.Label

@@ -5,8 +5,6 @@ Partial Class OptionsForm
     'Requerido por el Diseñador de Windows Forms
     Private _components As System.ComponentModel.IContainer
 
-    Friend WithEvents _waitersDataSet As CapaDatos.DsCamareros
-    Friend WithEvents _waitersBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _tabHelper As CapaUtil.TellaNoPestanya
     Friend WithEvents _sharedControlsTab As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents _tabPageGeneral As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -14,8 +12,6 @@ Partial Class OptionsForm
     Friend WithEvents _groupBoxFirst As System.Windows.Forms.GroupBox
     Friend WithEvents _buttonFirst As System.Windows.Forms.Button
     Friend WithEvents _buttonSecond As System.Windows.Forms.Button
-    Friend WithEvents _associatedLabel As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _codeSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _codeLabel As System.Windows.Forms.Label
     Friend WithEvents _codeEditor As CapaUtil.TellaNoEditorNumerico
@@ -49,7 +45,6 @@ Partial Class OptionsForm
     Friend WithEvents _shortNameOneLabel As System.Windows.Forms.Label
     Friend WithEvents _shortNameOneEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _imagePathPicture As CapaUtil.TellaNoPictureBinding
-    Friend WithEvents _maintenanceButton As CapaUtil.TellaNoBotonMto
     Friend WithEvents _passwordEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _tabPageThird As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _groupBoxThree As System.Windows.Forms.GroupBox
@@ -107,7 +102,6 @@ Partial Class OptionsForm
     Friend WithEvents _correctiveInvoicesCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _noDeleteIfReceiptCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _employeeSellerCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _secondMaintenanceButton As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButtonTwo As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _employeeTypeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _secondAssociatedLabel As CapaUtil.TellaNoLabelAsociado

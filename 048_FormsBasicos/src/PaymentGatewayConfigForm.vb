@@ -29,13 +29,9 @@ Partial Public Class PaymentGatewayConfigForm
     ''' control, not only on the selected one.
     ''' </summary>
     Friend WithEvents _sharedTabPage As UltraTabSharedControlsPage
-    Friend WithEvents _searchButton As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _toolStrip As CapaUtil.TellaNoToolStrip
-    Friend WithEvents _terminalLabel As System.Windows.Forms.Label
     Friend WithEvents _captionLabel1 As System.Windows.Forms.Label
     Friend WithEvents _textEditorA As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _advancedPanel As System.Windows.Forms.Panel
     Friend WithEvents _tcodEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _captionLabel2 As System.Windows.Forms.Label
     Friend WithEvents _paytefServerLabel As System.Windows.Forms.Label
@@ -54,7 +50,6 @@ Partial Public Class PaymentGatewayConfigForm
     Friend WithEvents _cyteviaPayActiveCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _timeoutEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _paytefTimeoutLabel As System.Windows.Forms.Label
-    Friend WithEvents _panel2 As System.Windows.Forms.Panel
     Friend WithEvents _tpvpcActiveCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _tpvpcTerminalEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _captionLabel3 As System.Windows.Forms.Label
@@ -107,7 +102,6 @@ Partial Public Class PaymentGatewayConfigForm
     Friend WithEvents _clearTpvEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _checkEditorC As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _openFileDialog2 As System.Windows.Forms.OpenFileDialog
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
     ''' <summary>
     ''' TellaNoPestanya is written unqualified here and resolves through Imports CapaUtil. _tabControlF
     ''' names the same type with the full CapaUtil prefix.
@@ -162,7 +156,6 @@ Partial Public Class PaymentGatewayConfigForm
     Friend WithEvents _tabPageN As UltraTabPageControl
     Friend WithEvents _tabPageO As UltraTabPageControl
     Friend WithEvents _gridD As CapaUtil.TellaNoGrid
-    Friend WithEvents _importConfigButton As CapaRecursos.BotonNaranja
     Friend WithEvents _paytefPrintTestButton As CapaRecursos.BotonNaranja
     Friend WithEvents _buttonA As CapaRecursos.BotonNaranja
     Friend WithEvents _buttonB As CapaRecursos.BotonNaranja

@@ -21,11 +21,7 @@ Partial Class PosSettingsForm2
     Friend WithEvents Codigo_Local As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents LblAlmacen_Salida As System.Windows.Forms.Label
     Friend WithEvents LblCodigo_Local As System.Windows.Forms.Label
-    Friend WithEvents _mtoButton1 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton1 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel1 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton2 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton2 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel2 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _secondTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
@@ -37,26 +33,12 @@ Partial Class PosSettingsForm2
     Friend WithEvents Forma_Pago2 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Forma_Pago1 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents LblForma_Pago1 As System.Windows.Forms.Label
-    Friend WithEvents _mtoButton3 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton3 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents FormaPago1Label As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton4 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton4 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel3 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton5 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton5 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel4 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton6 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton6 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel5 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton7 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton7 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel6 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton8 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton8 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel7 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton9 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton9 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel8 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _thirdTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _sectionGroup1 As System.Windows.Forms.GroupBox
@@ -72,10 +54,7 @@ Partial Class PosSettingsForm2
     Friend WithEvents LblMaxiPantalla_Defecto As System.Windows.Forms.Label
     Friend WithEvents LblCamarero_Defecto As System.Windows.Forms.Label
     Friend WithEvents LblDescuento As System.Windows.Forms.Label
-    Friend WithEvents _searchButton10 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel9 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton10 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton11 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel10 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Tipo_Precio_Personal As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents LblTipo_Precio_Personal As System.Windows.Forms.Label
@@ -96,9 +75,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents _sixthTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents Cantidad_Sola As CapaUtil.TellaNoEditorOption
     Friend WithEvents _sectionGroup6 As System.Windows.Forms.GroupBox
-    Friend WithEvents _clickButton1 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _mtoButton11 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton12 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel11 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Impresora_Comprobante_Tic_Aparc As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Imprimir_Comprobante_Aparcar As CapaUtil.TellaNoEditorCheck
@@ -160,15 +136,11 @@ Partial Class PosSettingsForm2
     Friend WithEvents Fondo_Espera_Tiempo_Activacion As CapaUtil.TellaNoEditorFecha
     Friend WithEvents Tiempo_Bloqueo_Automatico As CapaUtil.TellaNoEditorFecha
     Friend WithEvents Tiempo_Display_Mensaje_Cortesia As CapaUtil.TellaNoEditorFecha
-    Friend WithEvents _clickButton2 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _extraLabel1 As System.Windows.Forms.Label
     Friend WithEvents Diseno_Barra As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Activar_Diseno_Barra As CapaUtil.TellaNoEditorCheck
     Friend WithEvents Referencia_TicAparcado As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents AlRecuperar_TicAparcado As CapaUtil.TellaNoEditorOption
-    Friend WithEvents _extraLabel2 As System.Windows.Forms.Label
     Friend WithEvents LblReferencia_TicAparcado As System.Windows.Forms.Label
-    Friend WithEvents _extraLabel3 As System.Windows.Forms.Label
     Friend WithEvents GroupBox26 As System.Windows.Forms.GroupBox
     Friend WithEvents Exportar_Datos_Cierre_Dia As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _sectionGroup10 As System.Windows.Forms.GroupBox
@@ -185,14 +157,12 @@ Partial Class PosSettingsForm2
     Friend WithEvents Informes_Codigo_Desc As CapaUtil.TellaNoEditorOption
     Friend WithEvents Codigo_Plantilla_Com As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _mtoButton12 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton13 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel12 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Con_Dto_Linea As CapaUtil.TellaNoEditorCheck
     Friend WithEvents Con_Suplementos As CapaUtil.TellaNoEditorCheck
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Tipo_Agrupacion As CapaUtil.TellaNoEditorOption
     Friend WithEvents _mtoButton13 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton14 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel13 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Depar_Defecto_Suplementos As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Tipo_Precio_Regalo As CapaUtil.TellaNoEditorNumerico
@@ -270,12 +240,9 @@ Partial Class PosSettingsForm2
     Friend WithEvents Codigo_Config_Email As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents _mtoButton21 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton22 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents ZlbConfigEmail As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Label12 As System.Windows.Forms.Label
     Friend WithEvents Numero_Max_Repeticiones_Justificantes As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _clickButton3 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton4 As CapaUtil.TellaNoBotonClick
     Friend WithEvents DevoluIVA As CapaUtil.TellaNoEditorCheck
     Friend WithEvents Impresora_Comprobante_Tic_AparcLabel As System.Windows.Forms.Label
     Friend WithEvents LblNumeracion_Informes As System.Windows.Forms.Label
@@ -301,7 +268,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents Label19 As System.Windows.Forms.Label
     Friend WithEvents _searchButton24 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents Perfil_SuTurno As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _mtoButton22 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton25 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel21 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _profileLabel As System.Windows.Forms.Label
@@ -342,7 +308,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents _searchButton31 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel26 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton29 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton32 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel27 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton30 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton33 As CapaUtil.TellaNoBotonBuscador
@@ -362,7 +327,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents Salon_Utilizable1 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Multiseleccion_Lineas As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _sectionGroup14 As System.Windows.Forms.GroupBox
-    Friend WithEvents _mtoButton32 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton35 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel30 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Label37 As System.Windows.Forms.Label
@@ -389,13 +353,10 @@ Partial Class PosSettingsForm2
     Friend WithEvents _sectionGroup16 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkOption1 As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _checkOption2 As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _bindingSource1 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents _clickButton5 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _mtoButton35 As CapaUtil.TellaNoBotonMto
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents _searchButton37 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor1 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel33 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents _mtoButton36 As CapaUtil.TellaNoBotonMto
@@ -418,8 +379,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents Impresora_Informes As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents LblImpresora_Cajon As System.Windows.Forms.Label
     Friend WithEvents Impresora_Cajon As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _bindingSource3 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource4 As System.Windows.Forms.BindingSource
     Friend WithEvents _bindingSource5 As System.Windows.Forms.BindingSource
     Friend WithEvents _bindingSource6 As System.Windows.Forms.BindingSource
     Friend WithEvents _bindingSource7 As System.Windows.Forms.BindingSource
@@ -439,40 +398,29 @@ Partial Class PosSettingsForm2
     Friend WithEvents _clickButton14 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _clickButton15 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _mtoButton40 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton42 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor2 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel37 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton41 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton43 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor3 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel38 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _mtoButton42 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton44 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor4 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel39 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton43 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton45 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor5 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel40 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton44 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton46 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor6 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel41 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton45 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton47 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor7 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel42 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton46 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton48 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor8 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel43 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton47 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton49 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor9 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel44 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton48 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton50 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor10 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel45 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _mtoButton49 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _label38 As System.Windows.Forms.Label
@@ -485,7 +433,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents _clickButton16 As CapaUtil.TellaNoBotonClick
     Friend WithEvents SerieTicketCeroMto As CapaUtil.TellaNoBotonMto
     Friend WithEvents _textEditor12 As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _searchButton52 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel47 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _clickButton17 As CapaUtil.TellaNoBotonClick
     Friend WithEvents SerieRegaloMto As CapaUtil.TellaNoBotonMto
@@ -497,7 +444,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents SerieAbonos As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _searchButton54 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel49 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _groupBox22 As System.Windows.Forms.GroupBox
     Friend WithEvents Visualizar_Nivel_Comandas As CapaUtil.TellaNoEditorCheck
     Friend WithEvents Visualizar_Camarero_Comanda As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _sectionGroup17 As System.Windows.Forms.GroupBox
@@ -529,7 +475,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents AvisoMesas_MonitorDeEntrega As CapaUtil.TellaNoEditorOption
     Friend WithEvents _sectionGroup19 As System.Windows.Forms.GroupBox
     Friend WithEvents AvisoBarra_MonitorDeEntrega As CapaUtil.TellaNoEditorOption
-    Friend WithEvents _mtoButton52 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton57 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents ZlbFpErrores As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents FormaPago_ParaErrores As CapaUtil.TellaNoEditorNumerico
@@ -543,7 +488,6 @@ Partial Class PosSettingsForm2
     Friend WithEvents Diseno_Encargos As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Label18 As System.Windows.Forms.Label
     Friend WithEvents _sectionGroup21 As System.Windows.Forms.GroupBox
-    Friend WithEvents _clickButton22 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _mtoButton53 As CapaUtil.TellaNoBotonMto
     Friend WithEvents Label24 As System.Windows.Forms.Label
     Friend WithEvents _searchButton58 As CapaUtil.TellaNoBotonBuscador
@@ -561,14 +505,11 @@ Partial Class PosSettingsForm2
     Friend WithEvents _searchButton61 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel55 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Label26 As System.Windows.Forms.Label
-    Friend WithEvents _numericEditor2 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents Label27 As System.Windows.Forms.Label
-    Friend WithEvents _numericEditor3 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _sectionGroup22 As System.Windows.Forms.GroupBox
     Friend WithEvents _clickButton23 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _mtoButton57 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _extraLabel11 As System.Windows.Forms.Label
-    Friend WithEvents _searchButton62 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _textEditor14 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents LblSerieRectificativa As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _numericEditor4 As CapaUtil.TellaNoEditorNumerico

@@ -14,7 +14,6 @@ Partial Class SeriesConfigForm
     Friend WithEvents _groupBoxTwo As System.Windows.Forms.GroupBox
     Friend WithEvents _description As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _bindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _seriesDataSet As CapaDatos.DsSeries
     Friend WithEvents _seriesName As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _codeSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _changeDeliveryNotesPurchase As CapaUtil.TellaNoEditorCheck
@@ -39,7 +38,6 @@ Partial Class SeriesConfigForm
     Friend WithEvents _invoiceCopiesCount As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _vatFromItemOrCustomerSales As CapaUtil.TellaNoEditorOption
     Friend WithEvents _vatIncludedSales As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _receiveDeliveryNotesOtherSeriesPurchase As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _receiveOrdersOtherSeriesPurchase As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _receiveOrdersOtherSeriesSales As CapaUtil.TellaNoEditorCheck
@@ -101,7 +99,6 @@ Partial Class SeriesConfigForm
     Friend WithEvents _fieldLabelFour As Label
     Friend WithEvents _fieldLabelFive As Label
     Friend WithEvents _phonesLabel As Label
-    Friend WithEvents _nifLabel As Label
     Friend WithEvents _townLabel As Label
     Friend WithEvents _addressLabel As Label
     Friend WithEvents _tradeNameLabel As Label
@@ -122,8 +119,6 @@ Partial Class SeriesConfigForm
     Friend WithEvents _sepaReceiptLayout As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _eighteenthActionButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _nineteenthActionButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _label1 As System.Windows.Forms.Label
-    Friend WithEvents _panel2 As System.Windows.Forms.Panel
     Friend WithEvents _repetitionCommentLabel As System.Windows.Forms.Label
     Friend WithEvents _repetitionCommentSalesInvoices As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _certificateSearchButton As CapaUtil.TellaNoBotonBuscador

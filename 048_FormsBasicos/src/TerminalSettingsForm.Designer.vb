@@ -20,7 +20,6 @@ Partial Class TerminalSettingsForm
     Friend WithEvents _warehouseOutputEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _localCodeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _warehouseOutputLabel As System.Windows.Forms.Label
-    Friend WithEvents _localCodeLabel As System.Windows.Forms.Label
     Friend WithEvents _maintenanceButton1 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton1 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel1 As CapaUtil.TellaNoLabelAsociado
@@ -71,7 +70,6 @@ Partial Class TerminalSettingsForm
     Friend WithEvents _searchButton12 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel11 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _tabPage3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _groupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents _tabPage4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _groupBox12 As System.Windows.Forms.GroupBox
     Friend WithEvents _profileSearchButton As CapaUtil.TellaNoBotonBuscador
@@ -83,7 +81,6 @@ Partial Class TerminalSettingsForm
     Friend WithEvents _discountEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _maxScreenDefaultLabel As System.Windows.Forms.Label
     Friend WithEvents _waiterDefaultLabel As System.Windows.Forms.Label
-    Friend WithEvents _discountLabel As System.Windows.Forms.Label
     Friend WithEvents _searchButton13 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel12 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton13 As CapaUtil.TellaNoBotonMto
@@ -158,7 +155,6 @@ Partial Class TerminalSettingsForm
     Friend WithEvents _associatedLabel17 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _giftTerminalDestLabel As System.Windows.Forms.Label
     Friend WithEvents _giftPriceTypeLabel As System.Windows.Forms.Label
-    Friend WithEvents _groupBox19 As System.Windows.Forms.GroupBox
     Friend WithEvents _maintenanceButton17 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton19 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel18 As CapaUtil.TellaNoLabelAsociado
@@ -228,7 +224,6 @@ Partial Class TerminalSettingsForm
     Friend WithEvents _priceName2Editor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _priceName1Editor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _tabPage6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _groupBox26 As System.Windows.Forms.GroupBox
     Friend WithEvents _groupBox27 As System.Windows.Forms.GroupBox
     Friend WithEvents _infoLabel2Terminal As System.Windows.Forms.Label
     Friend WithEvents _maintenanceButton21 As CapaUtil.TellaNoBotonMto
@@ -267,7 +262,6 @@ Partial Class TerminalSettingsForm
     Private Impresora_Comprobante_Tic_AparcLabel As System.Windows.Forms.Label
     Private LblNumeracion_Informes As System.Windows.Forms.Label
     Private LblReferencia_TicAparcado As System.Windows.Forms.Label
-    Friend WithEvents _groupBox30 As System.Windows.Forms.GroupBox
     Friend WithEvents _lockReasonEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _terminalLockedCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _lockReasonLabel As System.Windows.Forms.Label
@@ -324,7 +318,6 @@ Partial Class TerminalSettingsForm
     Friend WithEvents _associatedLabel29 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _infoLabel21 As System.Windows.Forms.Label
     Friend WithEvents _tabPage8 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _groupBox36 As System.Windows.Forms.GroupBox
     Friend WithEvents _maintenanceButton28 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton32 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _printer3AssociatedLabel As CapaUtil.TellaNoLabelAsociado

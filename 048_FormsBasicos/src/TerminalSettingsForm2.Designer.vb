@@ -22,10 +22,8 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _warehouseOutputLabel As System.Windows.Forms.Label
     Friend WithEvents _localCodeLabel As System.Windows.Forms.Label
     Friend WithEvents _maintenanceButton1 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton1 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel1 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton2 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton2 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel2 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _tabPage2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _ticketPrinterGroup As System.Windows.Forms.GroupBox
@@ -34,10 +32,8 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _ticketPrinterLabel As System.Windows.Forms.Label
     Friend WithEvents _numericEditor2 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _maintenanceButton3 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton3 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel3 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton4 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton4 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel4 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _tabPage3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _paymentGroup As System.Windows.Forms.GroupBox
@@ -53,40 +49,29 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _paymentMethodEditor1 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _paymentMethodLabel1 As System.Windows.Forms.Label
     Friend WithEvents _maintenanceButton5 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton5 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents FormaPago1Label As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton6 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton6 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel5 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton7 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton7 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel6 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton8 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton8 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel7 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton9 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton9 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel8 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton10 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton10 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel9 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton11 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton11 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel10 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton12 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton12 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel11 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton13 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton13 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel12 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton14 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _searchButton14 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel13 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _tabPage4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _paymentAuxGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _tabPage5 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _profileGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents _profileSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel14 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _profilePlusLabel As System.Windows.Forms.Label
     Friend WithEvents _profilePlusEditor As CapaUtil.TellaNoEditorNumerico
@@ -95,7 +80,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _discountEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _defaultMaxScreenLabel As System.Windows.Forms.Label
     Friend WithEvents _defaultWaiterLabel As System.Windows.Forms.Label
-    Friend WithEvents _discountLabel As System.Windows.Forms.Label
     Friend WithEvents _searchButton15 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel15 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton15 As CapaUtil.TellaNoBotonMto
@@ -104,7 +88,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _personalPriceTypeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _personalPriceTypeLabel As System.Windows.Forms.Label
     Friend WithEvents _grid As CapaUtil.TellaNoGrid
-    Friend WithEvents _bindingSource2 As System.Windows.Forms.BindingSource
     Friend WithEvents _tabPage6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _bestPriceGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _bestPriceCustomerCheck As CapaUtil.TellaNoEditorCheck
@@ -121,7 +104,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _tabPage7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _soloQuantityOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _soloGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents _clickButton1 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _maintenanceButton16 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton17 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel17 As CapaUtil.TellaNoLabelAsociado
@@ -147,7 +129,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _displayCourtesyLine1Editor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _displayInitialLine2Editor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _displayInitialLine1Editor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _label1 As System.Windows.Forms.Label
     Friend WithEvents _displayFinalLine2Label As System.Windows.Forms.Label
     Friend WithEvents _displayFinalLine1Label As System.Windows.Forms.Label
     Friend WithEvents _displayCourtesyLine2Label As System.Windows.Forms.Label
@@ -185,15 +166,11 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _waitActivationTimeEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _autoLockTimeEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _courtesyMessageDisplayTimeEditor As CapaUtil.TellaNoEditorFecha
-    Friend WithEvents _clickButton2 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _barLayoutLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _activateBarLayoutCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _parkedTicketReferenceEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _onRecoverParkedTicketOption As CapaUtil.TellaNoEditorOption
-    Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _parkedTicketReferenceLabel As System.Windows.Forms.Label
-    Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _group26 As System.Windows.Forms.GroupBox
     Friend WithEvents _exportDayCloseDataCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _fastFoodGroup As System.Windows.Forms.GroupBox
@@ -238,7 +215,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _maintenanceButton21 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton22 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel22 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _label6 As System.Windows.Forms.Label
     Friend WithEvents _directCardPaymentEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _directPaymentOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _toolStripButton1 As System.Windows.Forms.ToolStripButton
@@ -300,8 +276,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _entriesPriceTypeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _consumptionLayoutLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _entriesLayoutLabel As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _clickButton3 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton4 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _mondayEndTimeEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _mondayStartTimeEditor As CapaUtil.TellaNoEditorFecha
     Friend WithEvents _thursdayEndTimeEditor As CapaUtil.TellaNoEditorFecha
@@ -323,11 +297,9 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _maintenanceButton26 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton27 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _linkedLabel26 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _clickButton5 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _wardrobeLayoutLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _reportPrintTypeOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _correctiveInvoicePrinterLabel As System.Windows.Forms.Label
-    Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _resetConsumptionsOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _resetHangersOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _group537 As System.Windows.Forms.GroupBox
@@ -339,11 +311,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _emailConfigLinkedLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _captionLabel21 As System.Windows.Forms.Label
     Friend WithEvents _maxRepeatReceiptsEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _clickButton6 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton7 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton8 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton9 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton10 As CapaUtil.TellaNoBotonClick
     Private Impresora_Comprobante_Tic_AparcLabel As System.Windows.Forms.Label
     Private LblNumeracion_Informes As System.Windows.Forms.Label
     Private _sectionLabel1 As System.Windows.Forms.Label
@@ -464,26 +431,17 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _group572 As System.Windows.Forms.GroupBox
     Friend WithEvents _optionCheck1 As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _optionCheck2 As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _bindingSource3 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource4 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource5 As System.Windows.Forms.BindingSource
-    Friend WithEvents _clickButton11 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _maintenanceButton39 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _captionLabel29 As System.Windows.Forms.Label
     Friend WithEvents _searchButton41 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor1 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel40 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _clickButton12 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _maintenanceButton40 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _captionLabel31 As System.Windows.Forms.Label
     Friend WithEvents _searchButton42 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor2 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel41 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _clickButton13 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _maintenanceButton41 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _sectionLabel7 As System.Windows.Forms.Label
     Friend WithEvents _searchButton43 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor3 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _correctiveSeriesLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _correctiveSeriesGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _maintenanceButton42 As CapaUtil.TellaNoBotonMto
@@ -506,14 +464,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _reportsPrinterEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _drawerPrinterLabel As System.Windows.Forms.Label
     Friend WithEvents _drawerPrinterEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _bindingSource6 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource7 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource8 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource9 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource10 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource11 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource12 As System.Windows.Forms.BindingSource
-    Friend WithEvents _bindingSource13 As System.Windows.Forms.BindingSource
     Friend WithEvents _bindingSource14 As System.Windows.Forms.BindingSource
     Friend WithEvents _bindingSource15 As System.Windows.Forms.BindingSource
     Friend WithEvents _clickButton14 As CapaUtil.TellaNoBotonClick
@@ -528,27 +478,21 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _clickButton23 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _maintenanceButton46 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton48 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor4 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel45 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton47 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton49 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor5 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel46 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton48 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton50 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor6 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel47 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton49 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton51 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor7 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel48 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton50 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton52 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor8 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel49 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton51 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton53 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _textEditor9 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _linkedLabel50 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _maintenanceButton52 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _searchButton54 As CapaUtil.TellaNoBotonBuscador
@@ -660,7 +604,6 @@ Partial Class TerminalSettingsForm2
     Friend WithEvents _clientAllowSimpleInvoiceCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _bindingSource22 As System.Windows.Forms.BindingSource
     Friend WithEvents _bindingSource23 As System.Windows.Forms.BindingSource
-    Friend WithEvents _closingGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _openDrawerAfterCloseCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _closeOnPaymentOption As CapaUtil.TellaNoEditorOption
     Friend WithEvents _disableDirectPaymentPersonalCheck As CapaUtil.TellaNoEditorCheck

@@ -1,5 +1,0 @@
-<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
-Partial Class ArticleForm
-    Inherits CapaUtil.zFormBase
-
-End Class
