@@ -91,7 +91,7 @@ Partial Class AdvancedNetworkOptionsForm
         Me.ConfirmButton.ConHover = True
         Me.ConfirmButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ConfirmButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ConfirmButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ConfirmarSalir
+        Me.ConfirmButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.ConfirmButton.Image = Nothing
         Me.ConfirmButton.Location = New System.Drawing.Point(341, 10)
         Me.ConfirmButton.Name = "Confirmar"
@@ -100,7 +100,7 @@ Partial Class AdvancedNetworkOptionsForm
         Me.ConfirmButton.TabIndex = 97
         Me.ConfirmButton.Text = "Confirmar y Salir"
         Me.ConfirmButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ConfirmButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ConfirmarSalir
+        Me.ConfirmButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'CancelButton
         '

@@ -633,16 +633,16 @@ Partial Public Class ArticleForm
 
         '27-04-2017-> [11883]
         'F.Critica.:  Se Modifica el formato de decimales: 2-->4; para evitar error/desconocimiento
-        TellaNoTCU.ConfigurarDecimales(zFormatStr.TipoDecimales._4, -1, False, False)
+        TellaNoTCU.ConfigurarDecimales(zFormatStr.TipoDecimales.Basico, -1, False, False)
         ' TellaNoTCU and TellaNoPMP show 4 decimals, Importe_Inicial and TellaNoPMS show 6, and the rest
         ' show 2. The other arguments match across all calls except the last flag.
-        Importe_InicialTellaNoLabelFormat.ConfigurarDecimales(zFormatStr.TipoDecimales._6, -1, False, True)
-        TellaNoPMP.ConfigurarDecimales(zFormatStr.TipoDecimales._4, -1, False, False)
-        TellaNoPMS.ConfigurarDecimales(zFormatStr.TipoDecimales._6, -1, False, True)
-        TellaNoUCUPC.ConfigurarDecimales(zFormatStr.TipoDecimales._2, -1, False, True)
-        UPCCMtoLabelFormat.ConfigurarDecimales(zFormatStr.TipoDecimales._2, -1, False, True)
-        TellaNoPAFN.ConfigurarDecimales(zFormatStr.TipoDecimales._2, -1, False, True)
-        Total_Escandallo_A_UPCCMtoLabelFormat.ConfigurarDecimales(zFormatStr.TipoDecimales._2, -1, False, True)
+        Importe_InicialTellaNoLabelFormat.ConfigurarDecimales(zFormatStr.TipoDecimales.Basico, -1, False, True)
+        TellaNoPMP.ConfigurarDecimales(zFormatStr.TipoDecimales.Basico, -1, False, False)
+        TellaNoPMS.ConfigurarDecimales(zFormatStr.TipoDecimales.Basico, -1, False, True)
+        TellaNoUCUPC.ConfigurarDecimales(zFormatStr.TipoDecimales.Basico, -1, False, True)
+        UPCCMtoLabelFormat.ConfigurarDecimales(zFormatStr.TipoDecimales.Basico, -1, False, True)
+        TellaNoPAFN.ConfigurarDecimales(zFormatStr.TipoDecimales.Basico, -1, False, True)
+        Total_Escandallo_A_UPCCMtoLabelFormat.ConfigurarDecimales(zFormatStr.TipoDecimales.Basico, -1, False, True)
 
         '11/02/2019
         If FeatureFlags.EsCanada() Then

@@ -705,7 +705,7 @@ Partial Class ArticleForm2
         Me.ButtonFifteen.BackColor = System.Drawing.Color.Transparent
         Me.ButtonFifteen.ConHover = True
         Me.ButtonFifteen.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonFifteen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonFifteen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonFifteen.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonFifteen.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonFifteen.Image = Nothing
@@ -724,7 +724,7 @@ Partial Class ArticleForm2
         Me.ButtonSixteen.BackColor = System.Drawing.Color.Transparent
         Me.ButtonSixteen.ConHover = True
         Me.ButtonSixteen.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonSixteen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonSixteen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonSixteen.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonSixteen.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonSixteen.Image = Nothing
@@ -1608,7 +1608,7 @@ Partial Class ArticleForm2
         Me.ButtonThirteen.BackColor = System.Drawing.Color.Transparent
         Me.ButtonThirteen.ConHover = True
         Me.ButtonThirteen.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonThirteen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonThirteen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonThirteen.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonThirteen.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonThirteen.Image = Nothing
@@ -1628,7 +1628,7 @@ Partial Class ArticleForm2
         Me.ButtonFourteen.BackColor = System.Drawing.Color.Transparent
         Me.ButtonFourteen.ConHover = True
         Me.ButtonFourteen.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonFourteen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonFourteen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonFourteen.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonFourteen.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonFourteen.Image = Nothing
@@ -1648,7 +1648,7 @@ Partial Class ArticleForm2
         Me.ButtonFive.BackColor = System.Drawing.Color.Transparent
         Me.ButtonFive.ConHover = True
         Me.ButtonFive.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonFive.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonFive.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonFive.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonFive.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonFive.Image = Nothing
@@ -1668,7 +1668,7 @@ Partial Class ArticleForm2
         Me.ButtonSix.BackColor = System.Drawing.Color.Transparent
         Me.ButtonSix.ConHover = True
         Me.ButtonSix.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonSix.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonSix.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonSix.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonSix.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonSix.Image = Nothing
@@ -1708,7 +1708,7 @@ Partial Class ArticleForm2
         Me.ButtonSeven.BackColor = System.Drawing.Color.Transparent
         Me.ButtonSeven.ConHover = True
         Me.ButtonSeven.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonSeven.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonSeven.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonSeven.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonSeven.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonSeven.Image = Nothing
@@ -1728,7 +1728,7 @@ Partial Class ArticleForm2
         Me.ButtonEight.BackColor = System.Drawing.Color.Transparent
         Me.ButtonEight.ConHover = True
         Me.ButtonEight.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonEight.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonEight.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonEight.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonEight.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonEight.Image = Nothing
@@ -1768,7 +1768,7 @@ Partial Class ArticleForm2
         Me.ButtonNine.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNine.ConHover = True
         Me.ButtonNine.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNine.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonNine.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonNine.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNine.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonNine.Image = Nothing
@@ -1788,7 +1788,7 @@ Partial Class ArticleForm2
         Me.ButtonTen.BackColor = System.Drawing.Color.Transparent
         Me.ButtonTen.ConHover = True
         Me.ButtonTen.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonTen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonTen.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonTen.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonTen.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonTen.Image = Nothing
@@ -1828,7 +1828,7 @@ Partial Class ArticleForm2
         Me.ButtonEleven.BackColor = System.Drawing.Color.Transparent
         Me.ButtonEleven.ConHover = True
         Me.ButtonEleven.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonEleven.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonEleven.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonEleven.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonEleven.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonEleven.Image = Nothing
@@ -1848,7 +1848,7 @@ Partial Class ArticleForm2
         Me.ButtonTwelve.BackColor = System.Drawing.Color.Transparent
         Me.ButtonTwelve.ConHover = True
         Me.ButtonTwelve.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonTwelve.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonTwelve.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonTwelve.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonTwelve.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonTwelve.Image = Nothing
@@ -1923,7 +1923,7 @@ Partial Class ArticleForm2
         Me.ButtonTwenty.BackColor = System.Drawing.Color.Transparent
         Me.ButtonTwenty.ConHover = True
         Me.ButtonTwenty.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonTwenty.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonTwenty.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonTwenty.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonTwenty.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonTwenty.Image = Nothing
@@ -1943,7 +1943,7 @@ Partial Class ArticleForm2
         Me.ButtonTwo.BackColor = System.Drawing.Color.Transparent
         Me.ButtonTwo.ConHover = True
         Me.ButtonTwo.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonTwo.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonTwo.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonTwo.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonTwo.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonTwo.Image = Nothing
@@ -1962,7 +1962,7 @@ Partial Class ArticleForm2
         Me.ButtonOne.BackColor = System.Drawing.Color.Transparent
         Me.ButtonOne.ConHover = True
         Me.ButtonOne.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonOne.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonOne.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonOne.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonOne.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonOne.Image = Nothing
@@ -2002,7 +2002,7 @@ Partial Class ArticleForm2
         Me.ButtonTwentyOne.BackColor = System.Drawing.Color.Transparent
         Me.ButtonTwentyOne.ConHover = True
         Me.ButtonTwentyOne.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonTwentyOne.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonTwentyOne.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonTwentyOne.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonTwentyOne.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonTwentyOne.Image = Nothing
@@ -2036,7 +2036,7 @@ Partial Class ArticleForm2
         Me.ButtonFour.BackColor = System.Drawing.Color.Transparent
         Me.ButtonFour.ConHover = True
         Me.ButtonFour.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonFour.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonFour.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonFour.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonFour.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonFour.Image = Nothing
@@ -2055,7 +2055,7 @@ Partial Class ArticleForm2
         Me.ButtonThree.BackColor = System.Drawing.Color.Transparent
         Me.ButtonThree.ConHover = True
         Me.ButtonThree.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonThree.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Blanco_Gris
+        Me.ButtonThree.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.ButtonThree.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonThree.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonThree.Image = Nothing

@@ -663,14 +663,14 @@ Partial Public Class ArticleForm3
         ' NumD and UD1 use Comercial_Impuesto. Importe_Inicial and UD2 use Comercial_Costes. UD3,
         ' UPC, PR4 and Total_Escandallo_A_UPC use Comercial_Pvp. The last argument is False only
         ' for the two Comercial_Impuesto fields.
-        Me.NumD_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Comercial_Impuesto, -1, False, False)
-        Me.Importe_InicialTellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Comercial_Costes, -1, False, True)
-        Me.UD1_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Comercial_Impuesto, -1, False, False)
-        Me.UD2_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Comercial_Costes, -1, False, True)
-        Me.UD3_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Comercial_Pvp, -1, False, True)
-        Me.UPCCMtoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Comercial_Pvp, -1, False, True)
-        Me.PR4_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Comercial_Pvp, -1, False, True)
-        Me.Total_Escandallo_A_UPCCMtoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Comercial_Pvp, -1, False, True)
+        Me.NumD_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Porcentaje, -1, False, False)
+        Me.Importe_InicialTellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.PrecioAlmacen, -1, False, True)
+        Me.UD1_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.Porcentaje, -1, False, False)
+        Me.UD2_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.PrecioAlmacen, -1, False, True)
+        Me.UD3_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.PrecioVenta, -1, False, True)
+        Me.UPCCMtoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.PrecioVenta, -1, False, True)
+        Me.PR4_TellaNoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.PrecioVenta, -1, False, True)
+        Me.Total_Escandallo_A_UPCCMtoLabelFormat.ConfigurarDecimales(CapaUtil.zFormatStr.TipoDecimales.PrecioVenta, -1, False, True)
 
         If FeatureFlags.AUTOSERVICIO_ES_ARTICULOS() Then
             ' The counter is declared outside the loop and starts at 0. It is incremented before

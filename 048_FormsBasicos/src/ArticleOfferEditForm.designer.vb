@@ -1586,7 +1586,7 @@ Partial Class ArticleOfferEditForm
         Me.KeyboardButton.ConHover = True
         Me.KeyboardButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.KeyboardButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Teclado
+        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.KeyboardButton.Image = Nothing
         Me.KeyboardButton.Location = New System.Drawing.Point(491, 13)
         Me.KeyboardButton.Name = "ButtonTeclado"
@@ -1595,7 +1595,7 @@ Partial Class ArticleOfferEditForm
         Me.KeyboardButton.TabIndex = 118
         Me.KeyboardButton.Text = "TECLADO"
         Me.KeyboardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Teclado
+        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

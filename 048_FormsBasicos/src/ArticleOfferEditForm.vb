@@ -30,13 +30,13 @@ Partial Public Class ArticleOfferEditForm
             CommerceOffersGroup.Enabled = False
             CommerceOffersGroup.Visible = False
 
-            Dim ltObligatorio = New CapaUtil.zClsRestriccion(zModTipos.TipoRes.resObligatorio)
+            Dim ltObligatorio = New CapaUtil.zClsRestriccion(zModTipos.TipoRes.SiempreValidar)
 
-            FocusManager.Add(OfferTypeOptionHos, zModTipos.TipoRes.resOpcional, Nothing, Nothing)
-            FocusManager.Add(EveryQtyEditorHos, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(GiftQtyEditorHos, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(GiftDeptEditorHos, zModTipos.TipoRes.resPositivo, 0D, ltObligatorio)
-            FocusManager.Add(GiftTextBoxHos, zModTipos.TipoRes.resOpcional, Nothing, Nothing)
+            FocusManager.Add(OfferTypeOptionHos, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+            FocusManager.Add(EveryQtyEditorHos, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(GiftQtyEditorHos, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(GiftDeptEditorHos, zModTipos.TipoRes.Unidades, 0D, ltObligatorio)
+            FocusManager.Add(GiftTextBoxHos, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
 
             ' Starts disabled, like the commerce group in the other branch and the Save and Cancel
@@ -51,52 +51,52 @@ Partial Public Class ArticleOfferEditForm
             Me.GroupBoxOfertasHOS.Enabled = False
             Me.GroupBoxOfertasHOS.Visible = False
 
-            Dim ltObligArticuloRegalo = New CapaUtil.zClsRestriccion(zModTipos.TipoRes.resObligatorioArticulo)
-            Dim ltObligDepartamentoRegalo = New CapaUtil.zClsRestriccion(zModTipos.TipoRes.resObligatorio)
+            Dim ltObligArticuloRegalo = New CapaUtil.zClsRestriccion(zModTipos.TipoRes.SiempreValidar)
+            Dim ltObligDepartamentoRegalo = New CapaUtil.zClsRestriccion(zModTipos.TipoRes.SiempreValidar)
 
             ' Both offer dates take CapaUtil.zSQL.FechaMinima() as their lower bound.
-            FocusManager.Add(Fecha_Inicial_Oferta, zModTipos.TipoRes.resFecha, CapaUtil.zSQL.FechaMinima(), Nothing)
-            FocusManager.Add(Fecha_Final_Oferta, zModTipos.TipoRes.resFecha, CapaUtil.zSQL.FechaMinima(), Nothing)
-            FocusManager.Add(Prefijo_Texto_Oferta, zModTipos.TipoRes.resOpcional, Nothing, Nothing)
-            FocusManager.Add(Tipo_Oferta_Activa, zModTipos.TipoRes.resOpcional, Nothing, Nothing)
-            FocusManager.Add(Oferta1_Precio, zModTipos.TipoRes.resImporte, 0D, Nothing)
-            FocusManager.Add(Oferta1_Dto, zModTipos.TipoRes.resPorcentaje, 0D, Nothing)
-            FocusManager.Add(Oferta2_Cada_x_Uds, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta2_x_Uds_Regalo, zModTipos.TipoRes.resCantidad, 0D, Nothing)
+            FocusManager.Add(Fecha_Inicial_Oferta, zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
+            FocusManager.Add(Fecha_Final_Oferta, zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
+            FocusManager.Add(Prefijo_Texto_Oferta, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+            FocusManager.Add(Tipo_Oferta_Activa, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+            FocusManager.Add(Oferta1_Precio, zModTipos.TipoRes.PrecioParaTotal, 0D, Nothing)
+            FocusManager.Add(Oferta1_Dto, zModTipos.TipoRes.Porcentaje, 0D, Nothing)
+            FocusManager.Add(Oferta2_Cada_x_Uds, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta2_x_Uds_Regalo, zModTipos.TipoRes.Unidades, 0D, Nothing)
             ' The gift article uses the article-specific obligatory restriction; the gift
             ' department below uses the plain obligatory one.
-            FocusManager.Add(Oferta2_Plu_Regalo, zModTipos.TipoRes.resPositivo, 0D, ltObligArticuloRegalo)
-            FocusManager.Add(Oferta2_Dep_Regalo, zModTipos.TipoRes.resPositivo, 0D, ltObligDepartamentoRegalo)
-            FocusManager.Add(Oferta2_Descrip_Regalo, zModTipos.TipoRes.resOpcional, Nothing, Nothing)
+            FocusManager.Add(Oferta2_Plu_Regalo, zModTipos.TipoRes.Unidades, 0D, ltObligArticuloRegalo)
+            FocusManager.Add(Oferta2_Dep_Regalo, zModTipos.TipoRes.Unidades, 0D, ltObligDepartamentoRegalo)
+            FocusManager.Add(Oferta2_Descrip_Regalo, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
-            FocusManager.Add(Oferta3_Primeras_x_Uds, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta3_TipoPrecio_Primeras, zModTipos.TipoRes.resOpcional, Nothing, Nothing)
-            FocusManager.Add(Oferta3_Precio_Primeras, zModTipos.TipoRes.resImporte, 0D, Nothing)
-            FocusManager.Add(Oferta3_Siguientes_x_Uds, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta3_Precio_Siguientes, zModTipos.TipoRes.resImporte, 0D, Nothing)
+            FocusManager.Add(Oferta3_Primeras_x_Uds, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta3_TipoPrecio_Primeras, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+            FocusManager.Add(Oferta3_Precio_Primeras, zModTipos.TipoRes.PrecioParaTotal, 0D, Nothing)
+            FocusManager.Add(Oferta3_Siguientes_x_Uds, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta3_Precio_Siguientes, zModTipos.TipoRes.PrecioParaTotal, 0D, Nothing)
 
-            FocusManager.Add(Oferta4_Cada_x_Uds, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta4_Precio, zModTipos.TipoRes.resImporte, 0D, Nothing)
+            FocusManager.Add(Oferta4_Cada_x_Uds, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta4_Precio, zModTipos.TipoRes.PrecioParaTotal, 0D, Nothing)
 
-            FocusManager.Add(Oferta5_Desde_x_Uds_1, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta5_Hasta_x_Uds_1, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta5_Precio_1, zModTipos.TipoRes.resImporte, 0D, Nothing)
-            FocusManager.Add(Oferta5_Descuento_1, zModTipos.TipoRes.resPorcentaje, 0D, Nothing)
+            FocusManager.Add(Oferta5_Desde_x_Uds_1, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta5_Hasta_x_Uds_1, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta5_Precio_1, zModTipos.TipoRes.PrecioParaTotal, 0D, Nothing)
+            FocusManager.Add(Oferta5_Descuento_1, zModTipos.TipoRes.Porcentaje, 0D, Nothing)
 
-            FocusManager.Add(Oferta5_Desde_x_Uds_2, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta5_Hasta_x_Uds_2, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta5_Precio_2, zModTipos.TipoRes.resImporte, 0D, Nothing)
-            FocusManager.Add(Oferta5_Descuento_2, zModTipos.TipoRes.resPorcentaje, 0D, Nothing)
+            FocusManager.Add(Oferta5_Desde_x_Uds_2, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta5_Hasta_x_Uds_2, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta5_Precio_2, zModTipos.TipoRes.PrecioParaTotal, 0D, Nothing)
+            FocusManager.Add(Oferta5_Descuento_2, zModTipos.TipoRes.Porcentaje, 0D, Nothing)
 
-            FocusManager.Add(Oferta5_Desde_x_Uds_3, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta5_Hasta_x_Uds_3, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta5_Precio_3, zModTipos.TipoRes.resImporte, 0D, Nothing)
-            FocusManager.Add(Oferta5_Descuento_3, zModTipos.TipoRes.resPorcentaje, 0D, Nothing)
+            FocusManager.Add(Oferta5_Desde_x_Uds_3, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta5_Hasta_x_Uds_3, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta5_Precio_3, zModTipos.TipoRes.PrecioParaTotal, 0D, Nothing)
+            FocusManager.Add(Oferta5_Descuento_3, zModTipos.TipoRes.Porcentaje, 0D, Nothing)
 
-            FocusManager.Add(Oferta5_Desde_x_Uds_4, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta5_Hasta_x_Uds_4, zModTipos.TipoRes.resCantidad, 0D, Nothing)
-            FocusManager.Add(Oferta5_Precio_4, zModTipos.TipoRes.resImporte, 0D, Nothing)
-            FocusManager.Add(Oferta5_Descuento_4, zModTipos.TipoRes.resPorcentaje, 0D, Nothing)
+            FocusManager.Add(Oferta5_Desde_x_Uds_4, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta5_Hasta_x_Uds_4, zModTipos.TipoRes.Unidades, 0D, Nothing)
+            FocusManager.Add(Oferta5_Precio_4, zModTipos.TipoRes.PrecioParaTotal, 0D, Nothing)
+            FocusManager.Add(Oferta5_Descuento_4, zModTipos.TipoRes.Porcentaje, 0D, Nothing)
 
             Me.CommerceOffersGroup.Enabled = False
 
@@ -118,7 +118,7 @@ Partial Public Class ArticleOfferEditForm
         ' Called once, after whichever branch ran, so it applies to the set of controls that
         ' branch registered.
         FocusManager.AsignarFiltrosEdicion(Me, Nothing, Nothing)
-        FocusManager.AsignarModoEdicion(TipoModoMto.mtoNormal, True)
+        FocusManager.AsignarModoEdicion(TipoModoMto.Inicial, True)
 
         ProfileValueLabel.Text = "0"
         ProfileDescriptionLabel.Text = Traduc(21023)

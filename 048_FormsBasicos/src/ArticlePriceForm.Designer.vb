@@ -383,7 +383,7 @@ Partial Class ArticlePriceForm
         Me.ClearScreenButton.TabIndex = 95
         Me.ClearScreenButton.Text = "Borrar Pantalla"
         Me.ClearScreenButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'UpdateButton
         '
@@ -392,7 +392,7 @@ Partial Class ArticlePriceForm
         Me.UpdateButton.ConHover = True
         Me.UpdateButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UpdateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpdateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar
+        Me.UpdateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.UpdateButton.Image = Nothing
         Me.UpdateButton.Location = New System.Drawing.Point(843, 9)
         Me.UpdateButton.Name = "btn_actualizar"
@@ -401,7 +401,7 @@ Partial Class ArticlePriceForm
         Me.UpdateButton.TabIndex = 96
         Me.UpdateButton.Text = "Actualizar"
         Me.UpdateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Actualizar
+        Me.UpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -457,7 +457,7 @@ Partial Class ArticlePriceForm
         Me.ShowKeyboardButton.TabIndex = 98
         Me.ShowKeyboardButton.Text = "Mostrar Teclado"
         Me.ShowKeyboardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ShowKeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ShowKeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DirectionOption
         '

@@ -581,7 +581,7 @@ Partial Class ArticulosVendingForm
         Me.BottomToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 625)
         Me.BottomToolStrip.Name = "tsInferior"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Blanco_Transparente
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(988, 23)
         Me.BottomToolStrip.TabIndex = 388
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -705,7 +705,7 @@ Partial Class ClientBulkEditForm
         Me.ChangeColumnButton.BackColor = System.Drawing.Color.Transparent
         Me.ChangeColumnButton.ConHover = True
         Me.ChangeColumnButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ChangeColumnButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Alternativo
+        Me.ChangeColumnButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.ChangeColumnButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ChangeColumnButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ChangeColumnButton.Image = Nothing
@@ -841,7 +841,7 @@ Partial Class ClientBulkEditForm
         Me.ResetButton.BackColor = System.Drawing.Color.Transparent
         Me.ResetButton.ConHover = True
         Me.ResetButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ResetButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Alternativo
+        Me.ResetButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.ResetButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResetButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ResetButton.Image = Nothing
@@ -861,7 +861,7 @@ Partial Class ClientBulkEditForm
         Me.LoadButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Alternativo
+        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadButton.Image = Nothing
@@ -964,7 +964,7 @@ Partial Class ClientBulkEditForm
         Me.LoadColumnsButton.BackColor = System.Drawing.Color.Transparent
         Me.LoadColumnsButton.ConHover = True
         Me.LoadColumnsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LoadColumnsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Alternativo
+        Me.LoadColumnsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.LoadColumnsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadColumnsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadColumnsButton.Image = Nothing
@@ -984,7 +984,7 @@ Partial Class ClientBulkEditForm
         Me.SelectAllColumnsButton.BackColor = System.Drawing.Color.Transparent
         Me.SelectAllColumnsButton.ConHover = True
         Me.SelectAllColumnsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SelectAllColumnsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Alternativo
+        Me.SelectAllColumnsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.SelectAllColumnsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SelectAllColumnsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SelectAllColumnsButton.Image = Nothing
@@ -1003,7 +1003,7 @@ Partial Class ClientBulkEditForm
         Me.SelectNoneColumnsButton.BackColor = System.Drawing.Color.Transparent
         Me.SelectNoneColumnsButton.ConHover = True
         Me.SelectNoneColumnsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SelectNoneColumnsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Alternativo
+        Me.SelectNoneColumnsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Secundario
         Me.SelectNoneColumnsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SelectNoneColumnsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SelectNoneColumnsButton.Image = Nothing

@@ -56,72 +56,72 @@ Public Class ClientBulkEditForm
         ListaCampos.Add("Tel_Fijo_Envio_SDO")
         ListaCampos.Add("Tel_Movil_Envio_SDO")
 
-        Foco.Add(ClientStartEditor, zModTipos.TipoRes.ResNumber, 0, Nothing)
+        Foco.Add(ClientStartEditor, zModTipos.TipoRes.Numerico9, 0, Nothing)
         ' These defaults match the editors' MinValue and MaxValue of 0 and 999999, so the starting
         ' range covers every code they accept.
-        Foco.Add(ClientEndEditor, zModTipos.TipoRes.ResNumber, 999999, Nothing)
+        Foco.Add(ClientEndEditor, zModTipos.TipoRes.Numerico9, 999999, Nothing)
 
-        Foco.Add(AllFieldsCheck, zModTipos.TipoRes.ResString, Nothing, Nothing)
+        Foco.Add(AllFieldsCheck, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
         'Ponemos las columnas que queramos que salgan en editar
-        Foco.AddGrid(ClientsGrid, zModTipos.TipoRes.ResGridEnter, Nothing)
+        Foco.AddGrid(ClientsGrid, zModTipos.TipoRes.GridEditable, Nothing)
         'Para el resto de columnas que son string hay lo mismo
         Try
             ' Every String column gets the generic string rule first. The typed rules for specific
             ' columns are registered after this loop.
             For Each col As System.Data.DataColumn In ClientsDataSet.Clientes.Columns
                 If col.DataType Is GetType(String) Then
-                    Foco.AddGridR(ClientsGrid, col.ColumnName, zModTipos.TipoRes.ResString, "", Nothing)
+                    Foco.AddGridR(ClientsGrid, col.ColumnName, zModTipos.TipoRes.Ninguna, "", Nothing)
                 End If
             Next
         Catch ex As Exception
         End Try
 
         'Codigo
-        Foco.AddGridR(ClientsGrid, "Codigo", zModTipos.TipoRes.ResNumClave, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Codigo", zModTipos.TipoRes.Numerico9, Nothing, Nothing)
 
 
         'Descuento
-        Foco.AddGridR(ClientsGrid, "Descuento", zModTipos.TipoRes.ResPorcen, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Descuento", zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
         'Tipo de Precio
-        Foco.AddGridR(ClientsGrid, "Tipo_Precio", zModTipos.TipoRes.ResTipPre, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Tipo_Precio", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Forma de Pago
-        Foco.AddGridR(ClientsGrid, "Forma_Pago", zModTipos.TipoRes.ResFact, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Forma_Pago", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
         'Día Pago 1
-        Foco.AddGridR(ClientsGrid, "Dia_Pago1", zModTipos.TipoRes.ResFact, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Dia_Pago1", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Día Pago 2
-        Foco.AddGridR(ClientsGrid, "Dia_Pago2", zModTipos.TipoRes.ResFact, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Dia_Pago2", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Facturar desde TPV que Facturar
-        Foco.AddGridR(ClientsGrid, "Facturar_Desde_Tpv_Que_Hacer", zModTipos.TipoRes.ResTipPre, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Facturar_Desde_Tpv_Que_Hacer", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
         'Importe Máximo Crédito.
-        Foco.AddGridR(ClientsGrid, "Imp_Max_Credito", zModTipos.TipoRes.ResImporte, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Imp_Max_Credito", zModTipos.TipoRes.PrecioParaTotal, Nothing, Nothing)
         'Número Copias Factura.
-        Foco.AddGridR(ClientsGrid, "Num_Copias_Fra", zModTipos.TipoRes.ResTipPre, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Num_Copias_Fra", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Representante.
-        Foco.AddGridR(ClientsGrid, "Representante", zModTipos.TipoRes.ResTipCuenta, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Representante", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Porcentaje Comisión.
-        Foco.AddGridR(ClientsGrid, "Porcen_Comision", zModTipos.TipoRes.ResPorcen, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Porcen_Comision", zModTipos.TipoRes.Porcentaje, Nothing, Nothing)
         'Zona.
-        Foco.AddGridR(ClientsGrid, "Zona", zModTipos.TipoRes.ResCod, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Zona", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Mínimo a Facturar.
-        Foco.AddGridR(ClientsGrid, "Minimo_A_Facturar", zModTipos.TipoRes.ResImporte, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Minimo_A_Facturar", zModTipos.TipoRes.PrecioParaTotal, Nothing, Nothing)
         'Código IVA.
-        Foco.AddGridR(ClientsGrid, "Codigo_Iva", zModTipos.TipoRes.ResFact, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Codigo_Iva", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
         'Tipo Cliente.
-        Foco.AddGridR(ClientsGrid, "Tipo_Cliente", zModTipos.TipoRes.ResFact, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Tipo_Cliente", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Tpv Qué Tarifa Aplicar.
-        Foco.AddGridR(ClientsGrid, "Tpv_QueTarifaAplicar", zModTipos.TipoRes.ResTipPre, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Tpv_QueTarifaAplicar", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Tipo Remesa.
-        Foco.AddGridR(ClientsGrid, "Tipo_Remesa", zModTipos.TipoRes.ResFact, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Tipo_Remesa", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Tarifa Cliente.
-        Foco.AddGridR(ClientsGrid, "Tarifa_Cliente", zModTipos.TipoRes.ResFact, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Tarifa_Cliente", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Opción Documentos Tpv.
-        Foco.AddGridR(ClientsGrid, "Opcion_Documentos_Tpv", zModTipos.TipoRes.ResTipPre, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Opcion_Documentos_Tpv", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         'Relaciones Públicas.
-        Foco.AddGridR(ClientsGrid, "Relaciones_Publicas", zModTipos.TipoRes.ResTipCuenta, Nothing, Nothing)
+        Foco.AddGridR(ClientsGrid, "Relaciones_Publicas", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
 
         ' Codigo is shaded grey to set the key column apart from the editable ones.
@@ -129,7 +129,7 @@ Public Class ClientBulkEditForm
 
         Foco.AsignarFiltrosEdicion(Me, Nothing, Nothing)
 
-        Foco.AsignarModoEdicion(zModTipos.TipoModoMto.ModificacionMasiva, True)
+        Foco.AsignarModoEdicion(zModTipos.TipoModoMto.Edicion, True)
         ' Rows cannot be added or deleted, so only records that were loaded can be changed.
         ClientsGrid.DisplayLayout.Bands(0).Override.AllowAddNew = Infragistics.Win.UltraWinGrid.AllowAddNew.No
         ClientsGrid.DisplayLayout.Bands(0).Override.AllowDelete = Infragistics.Win.DefaultableBoolean.False

@@ -1311,7 +1311,7 @@ Partial Public Class ClientDataForm
         Me.Importe_Cobrado_Albaranes.TabIndex = 39
         Me.Importe_Cobrado_Albaranes.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Importe_Cobrado_Albaranes.Value = Nothing
-        Me.Importe_Cobrado_Albaranes.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Importe_Cobrado_Albaranes.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Importe_Cobrado_Albaranes.VerFechaLimite = New Date(CType(0, Long))
         '
         'No_Pend_Si_Credito_Superado
@@ -1408,7 +1408,7 @@ Partial Public Class ClientDataForm
         Me.Total_Credito_Pendiente.TabIndex = 5
         Me.Total_Credito_Pendiente.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Credito_Pendiente.Value = Nothing
-        Me.Total_Credito_Pendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Total_Credito_Pendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Credito_Pendiente.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblImp_Pendiente_Facturar
@@ -1432,7 +1432,7 @@ Partial Public Class ClientDataForm
         Me.Imp_Pendiente_Facturar.TabIndex = 3
         Me.Imp_Pendiente_Facturar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Imp_Pendiente_Facturar.Value = Nothing
-        Me.Imp_Pendiente_Facturar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Imp_Pendiente_Facturar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Imp_Pendiente_Facturar.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblImp_Pendiente_Cobrar
@@ -1456,7 +1456,7 @@ Partial Public Class ClientDataForm
         Me.Imp_Pendiente_Cobrar.TabIndex = 1
         Me.Imp_Pendiente_Cobrar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Imp_Pendiente_Cobrar.Value = Nothing
-        Me.Imp_Pendiente_Cobrar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Imp_Pendiente_Cobrar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Imp_Pendiente_Cobrar.VerFechaLimite = New Date(CType(0, Long))
         '
         'BankTabPage
@@ -1877,7 +1877,7 @@ Partial Public Class ClientDataForm
         Me.ReferenceFormatLabel.TabIndex = 4
         Me.ReferenceFormatLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.ReferenceFormatLabel.Value = Nothing
-        Me.ReferenceFormatLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.ReferenceFormatLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.ReferenceFormatLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'ReferenceCaptionLabel

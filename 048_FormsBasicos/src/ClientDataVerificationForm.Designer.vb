@@ -45,7 +45,7 @@ Partial Class ClientDataVerificationForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botSalir
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(73, 16)
         Me.ExitButton.Name = "btn_salir"
@@ -54,7 +54,7 @@ Partial Class ClientDataVerificationForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SalirNaranja
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'ReviewButton
         '
@@ -63,7 +63,7 @@ Partial Class ClientDataVerificationForm
         Me.ReviewButton.ConHover = True
         Me.ReviewButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReviewButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ReviewButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botAceptar
+        Me.ReviewButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.ReviewButton.Image = Nothing
         Me.ReviewButton.Location = New System.Drawing.Point(810, 16)
         Me.ReviewButton.Name = "BtnRepasar"
@@ -72,7 +72,7 @@ Partial Class ClientDataVerificationForm
         Me.ReviewButton.TabIndex = 6
         Me.ReviewButton.Text = "Repasar"
         Me.ReviewButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ReviewButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AceptarNaranja
+        Me.ReviewButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'InfoLabel
         '
@@ -154,7 +154,7 @@ Partial Class ClientDataVerificationForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.botAyuda
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(418, 16)
         Me.HelpButton.Name = "BtnAyuda"
@@ -163,7 +163,7 @@ Partial Class ClientDataVerificationForm
         Me.HelpButton.TabIndex = 9
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.AyudaNaranja
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'FormVerificardatosCliente
         '

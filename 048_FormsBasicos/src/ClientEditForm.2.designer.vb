@@ -1259,7 +1259,7 @@ Partial Class ClientEditForm
         Me.Importe_Cobrado_Albaranes.TabIndex = 39
         Me.Importe_Cobrado_Albaranes.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Importe_Cobrado_Albaranes.Value = Nothing
-        Me.Importe_Cobrado_Albaranes.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Si6
+        Me.Importe_Cobrado_Albaranes.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Importe_Cobrado_Albaranes.VerFechaLimite = New Date(CType(0, Long))
         '
         'Deshabilitar_Sin_Empleado
@@ -1447,7 +1447,7 @@ Partial Class ClientEditForm
         Me.Total_Credito_Pendiente.TabIndex = 5
         Me.Total_Credito_Pendiente.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Credito_Pendiente.Value = Nothing
-        Me.Total_Credito_Pendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Si6
+        Me.Total_Credito_Pendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Credito_Pendiente.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblImp_Pendiente_Facturar
@@ -1471,7 +1471,7 @@ Partial Class ClientEditForm
         Me.Imp_Pendiente_Facturar.TabIndex = 3
         Me.Imp_Pendiente_Facturar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Imp_Pendiente_Facturar.Value = Nothing
-        Me.Imp_Pendiente_Facturar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Si6
+        Me.Imp_Pendiente_Facturar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Imp_Pendiente_Facturar.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblImp_Pendiente_Cobrar
@@ -1495,7 +1495,7 @@ Partial Class ClientEditForm
         Me.Imp_Pendiente_Cobrar.TabIndex = 1
         Me.Imp_Pendiente_Cobrar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Imp_Pendiente_Cobrar.Value = Nothing
-        Me.Imp_Pendiente_Cobrar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Si6
+        Me.Imp_Pendiente_Cobrar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Imp_Pendiente_Cobrar.VerFechaLimite = New Date(CType(0, Long))
         '
         'BankTabPage
@@ -1918,7 +1918,7 @@ Partial Class ClientEditForm
         Me.CreditLimitLabel.TabIndex = 4
         Me.CreditLimitLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.CreditLimitLabel.Value = Nothing
-        Me.CreditLimitLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Si6
+        Me.CreditLimitLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.CreditLimitLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblCreditTotal

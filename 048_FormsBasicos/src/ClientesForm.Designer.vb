@@ -1221,7 +1221,7 @@ Partial Class ClientesForm
         Me.BarraHerramientas.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopiarDatosEnvioItem, Me.VerificarDatosItem})
         Me.BarraHerramientas.Location = New System.Drawing.Point(0, 679)
         Me.BarraHerramientas.Name = "ToolStrip1"
-        Me.BarraHerramientas.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Opcion2
+        Me.BarraHerramientas.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BarraHerramientas.Size = New System.Drawing.Size(930, 25)
         Me.BarraHerramientas.TabIndex = 33
         Me.BarraHerramientas.Text = "ToolStrip1"

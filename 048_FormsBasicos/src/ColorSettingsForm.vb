@@ -21,7 +21,7 @@ Public Class ColorSettingsForm
     ''' not the layout, decides where the cursor goes next.
     ''' </summary>
     Private Sub FijarFoco(ByVal foco As zClsFoco)
-        Dim Res As New zClsRestriccion(TipoRes.PermitirTodosLosDatos)
+        Dim Res As New zClsRestriccion(TipoRes.GridEditable)
 
         ' The key grid keeps a fixed set of rows: lines can be edited, but not added or deleted.
         Res.GridPermitirBorrarLineas = False
@@ -130,20 +130,20 @@ Public Class ColorSettingsForm
 
         ' Res applies to the grid as a whole, so the no-insert and no-delete rules cover every
         ' column registered below.
-        foco.AddGrid(GridTeclas, TipoRes.PermitirTodosLosDatos, Res)
+        foco.AddGrid(GridTeclas, TipoRes.GridEditable, Res)
 
         ' Column keys are plain strings and must match the column names of the grid's data. A
         ' renamed column compiles but no longer matches here.
-        foco.AddGridR(GridTeclas, "Codigo", TipoRes.PermitirTodosLosDatos)
-        foco.AddGridR(GridTeclas, "Linea", TipoRes.PermitirTodosLosDatos)
-        foco.AddGridR(GridTeclas, "Tecla", TipoRes.PermitirTodosLosDatos)
+        foco.AddGridR(GridTeclas, "Codigo", TipoRes.GridEditable)
+        foco.AddGridR(GridTeclas, "Linea", TipoRes.GridEditable)
+        foco.AddGridR(GridTeclas, "Tecla", TipoRes.GridEditable)
 
-        foco.AddGridR(GridTeclas, "Apariencia", TipoRes.PermitirTodosLosDatos)
-        foco.AddGridR(GridTeclas, "RadioEsquinas", TipoRes.PermitirTodosLosDatos)
-        foco.AddGridR(GridTeclas, "Tamanyo_Borde", TipoRes.PermitirTodosLosDatos)
-        foco.AddGridR(GridTeclas, "Color_Borde", TipoRes.PermitirTodosLosDatos)
-        foco.AddGridR(GridTeclas, "Color_Texto", TipoRes.PermitirTodosLosDatos)
-        foco.AddGridR(GridTeclas, "Color_Interior", TipoRes.PermitirTodosLosDatos)
+        foco.AddGridR(GridTeclas, "Apariencia", TipoRes.GridEditable)
+        foco.AddGridR(GridTeclas, "RadioEsquinas", TipoRes.GridEditable)
+        foco.AddGridR(GridTeclas, "Tamanyo_Borde", TipoRes.GridEditable)
+        foco.AddGridR(GridTeclas, "Color_Borde", TipoRes.GridEditable)
+        foco.AddGridR(GridTeclas, "Color_Texto", TipoRes.GridEditable)
+        foco.AddGridR(GridTeclas, "Color_Interior", TipoRes.GridEditable)
 
     End Sub
 

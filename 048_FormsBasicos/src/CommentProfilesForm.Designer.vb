@@ -458,7 +458,7 @@ Partial Class CommentProfilesForm
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewLineButton, Me.InsertLineButton, Me.DeleteLineButton, Me.UtilitiesButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 571)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.BlueOffice
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Azul
         Me.MainToolStrip.Size = New System.Drawing.Size(773, 25)
         Me.MainToolStrip.TabIndex = 32
         Me.MainToolStrip.Text = "ToolStrip1"

@@ -710,7 +710,7 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsAddAllButton.BackColor = System.Drawing.Color.Transparent
         Me.OperatorsAddAllButton.ConHover = True
         Me.OperatorsAddAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OperatorsAddAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.OperatorsAddAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.OperatorsAddAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OperatorsAddAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.OperatorsAddAllButton.Image = Nothing
@@ -721,7 +721,7 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsAddAllButton.TabIndex = 430
         Me.OperatorsAddAllButton.Text = ">>"
         Me.OperatorsAddAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.OperatorsAddAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.No_Especificado
+        Me.OperatorsAddAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'OperatorsGrid
         '
@@ -771,9 +771,9 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsUpButton.BackColor = System.Drawing.Color.Transparent
         Me.OperatorsUpButton.ConHover = True
         Me.OperatorsUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OperatorsUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.OperatorsUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.OperatorsUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OperatorsUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Arriba_1
+        Me.OperatorsUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.OperatorsUpButton.Image = Nothing
         Me.OperatorsUpButton.Location = New System.Drawing.Point(303, 106)
         Me.OperatorsUpButton.Name = "BtnOpersUp"
@@ -782,7 +782,7 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsUpButton.TabIndex = 428
         Me.OperatorsUpButton.Text = Nothing
         Me.OperatorsUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.OperatorsUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Arriba_1
+        Me.OperatorsUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'OperatorsDownButton
         '
@@ -790,9 +790,9 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsDownButton.BackColor = System.Drawing.Color.Transparent
         Me.OperatorsDownButton.ConHover = True
         Me.OperatorsDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OperatorsDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.OperatorsDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.OperatorsDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OperatorsDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Abajo_1
+        Me.OperatorsDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.OperatorsDownButton.Image = Nothing
         Me.OperatorsDownButton.Location = New System.Drawing.Point(303, 252)
         Me.OperatorsDownButton.Name = "BtnOpersDown"
@@ -801,7 +801,7 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsDownButton.TabIndex = 427
         Me.OperatorsDownButton.Text = Nothing
         Me.OperatorsDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.OperatorsDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Abajo_1
+        Me.OperatorsDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'OperatorsEndButton
         '
@@ -809,9 +809,9 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsEndButton.BackColor = System.Drawing.Color.Transparent
         Me.OperatorsEndButton.ConHover = True
         Me.OperatorsEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OperatorsEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.OperatorsEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.OperatorsEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OperatorsEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Final
+        Me.OperatorsEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.OperatorsEndButton.Image = Nothing
         Me.OperatorsEndButton.Location = New System.Drawing.Point(303, 295)
         Me.OperatorsEndButton.Name = "BtnOpersFin"
@@ -820,7 +820,7 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsEndButton.TabIndex = 426
         Me.OperatorsEndButton.Text = Nothing
         Me.OperatorsEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.OperatorsEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Final
+        Me.OperatorsEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ultimo
         '
         'OperatorsStartButton
         '
@@ -828,9 +828,9 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsStartButton.BackColor = System.Drawing.Color.Transparent
         Me.OperatorsStartButton.ConHover = True
         Me.OperatorsStartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.OperatorsStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.OperatorsStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.OperatorsStartButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.OperatorsStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Principio
+        Me.OperatorsStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.OperatorsStartButton.Image = Nothing
         Me.OperatorsStartButton.Location = New System.Drawing.Point(303, 63)
         Me.OperatorsStartButton.Name = "BtnOpersIni"
@@ -839,7 +839,7 @@ Partial Class ConfigRecargasMovilForm
         Me.OperatorsStartButton.TabIndex = 425
         Me.OperatorsStartButton.Text = Nothing
         Me.OperatorsStartButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.OperatorsStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Principio
+        Me.OperatorsStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Primero
         '
         'LinesClearAllButton
         '
@@ -847,7 +847,7 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesClearAllButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesClearAllButton.ConHover = True
         Me.LinesClearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.LinesClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.LinesClearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LinesClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.LinesClearAllButton.Image = Nothing
@@ -858,7 +858,7 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesClearAllButton.TabIndex = 424
         Me.LinesClearAllButton.Text = "Todo"
         Me.LinesClearAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.No_Especificado
+        Me.LinesClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'LinesClearLineButton
         '
@@ -866,7 +866,7 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesClearLineButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesClearLineButton.ConHover = True
         Me.LinesClearLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.LinesClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.LinesClearLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LinesClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Sin_Icono
         Me.LinesClearLineButton.Image = Nothing
@@ -877,7 +877,7 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesClearLineButton.TabIndex = 423
         Me.LinesClearLineButton.Text = "Linea"
         Me.LinesClearLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.No_Especificado
+        Me.LinesClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'LinesUpButton
         '
@@ -885,9 +885,9 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesUpButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesUpButton.ConHover = True
         Me.LinesUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.LinesUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.LinesUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinesUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Arriba_1
+        Me.LinesUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.LinesUpButton.Image = Nothing
         Me.LinesUpButton.Location = New System.Drawing.Point(652, 106)
         Me.LinesUpButton.Name = "BtnLineasUp"
@@ -896,7 +896,7 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesUpButton.TabIndex = 421
         Me.LinesUpButton.Text = Nothing
         Me.LinesUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Arriba_1
+        Me.LinesUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'LinesDownButton
         '
@@ -904,9 +904,9 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesDownButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesDownButton.ConHover = True
         Me.LinesDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.LinesDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.LinesDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinesDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Abajo_1
+        Me.LinesDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.LinesDownButton.Image = Nothing
         Me.LinesDownButton.Location = New System.Drawing.Point(652, 252)
         Me.LinesDownButton.Name = "BtnLineasDown"
@@ -915,7 +915,7 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesDownButton.TabIndex = 420
         Me.LinesDownButton.Text = Nothing
         Me.LinesDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Abajo_1
+        Me.LinesDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'LinesEndButton
         '
@@ -923,9 +923,9 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesEndButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesEndButton.ConHover = True
         Me.LinesEndButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.LinesEndButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.LinesEndButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinesEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Final
+        Me.LinesEndButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinVertical
         Me.LinesEndButton.Image = Nothing
         Me.LinesEndButton.Location = New System.Drawing.Point(652, 295)
         Me.LinesEndButton.Name = "BtnLineasFin"
@@ -934,7 +934,7 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesEndButton.TabIndex = 419
         Me.LinesEndButton.Text = Nothing
         Me.LinesEndButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Final
+        Me.LinesEndButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ultimo
         '
         'LinesStartButton
         '
@@ -942,9 +942,9 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesStartButton.BackColor = System.Drawing.Color.Transparent
         Me.LinesStartButton.ConHover = True
         Me.LinesStartButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LinesStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Plano
+        Me.LinesStartButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.LinesStartButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LinesStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Principio
+        Me.LinesStartButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioVertical
         Me.LinesStartButton.Image = Nothing
         Me.LinesStartButton.Location = New System.Drawing.Point(652, 63)
         Me.LinesStartButton.Name = "BtnLineasIni"
@@ -953,7 +953,7 @@ Partial Class ConfigRecargasMovilForm
         Me.LinesStartButton.TabIndex = 418
         Me.LinesStartButton.Text = Nothing
         Me.LinesStartButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LinesStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Principio
+        Me.LinesStartButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Primero
         '
         'LinesGrid
         '
@@ -1057,7 +1057,7 @@ Partial Class ConfigRecargasMovilForm
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintTicketButton, Me.QueryBalanceButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 483)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Naranja
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(739, 25)
         Me.MainToolStrip.TabIndex = 68
         Me.MainToolStrip.Text = "ToolStrip1"

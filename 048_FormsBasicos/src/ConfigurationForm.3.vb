@@ -106,7 +106,7 @@ Partial Class ConfigurationForm
         oFoco.Add(Me.Num_Decimales_Unidades_Venta, , 3)
 
         ' Ventas Comanda
-        oFoco.Add(Me.ImporteMaximoFacturarComanda, CapaUtil.zModTipos.TipoRes.Decimal)
+        oFoco.Add(Me.ImporteMaximoFacturarComanda, CapaUtil.zModTipos.TipoRes.Precio)
         oFoco.Add(Me.Agrupacion1)
         oFoco.Add(Me.Agrupacion2)
         oFoco.Add(Me.Agrupacion3)
@@ -117,8 +117,8 @@ Partial Class ConfigurationForm
         ' *********
 
         oFoco.Add(Me.ActivarReservas, , 1)
-        oFoco.Add(Me.Tiempo_Apertura_Mesas_Anterior, CapaUtil.zModTipos.TipoRes.NormalHora)
-        oFoco.Add(Me.Tiempo_Cierre_Mesas, CapaUtil.zModTipos.TipoRes.NormalHora)
+        oFoco.Add(Me.Tiempo_Apertura_Mesas_Anterior, CapaUtil.zModTipos.TipoRes.HoraMin)
+        oFoco.Add(Me.Tiempo_Cierre_Mesas, CapaUtil.zModTipos.TipoRes.HoraMin)
 
         oFoco.Add(Me.OptionChoiceA)
         oFoco.Add(Me.Precio_Mitades_Fastfood, , 1)
@@ -167,7 +167,7 @@ Partial Class ConfigurationForm
         ' The shop and demo editions both register this field. EsVersion_Demo is called without
         ' parentheses, which VB allows for a parameterless function.
         If (FeatureFlags.EsVersion_Tienda() = True) OrElse (FeatureFlags.EsVersion_Demo) Then
-            oFoco.Add(Me.Plu_Entregas_Cta_Encargos, CapaUtil.zModTipos.TipoRes.NumProducto)
+            oFoco.Add(Me.Plu_Entregas_Cta_Encargos, CapaUtil.zModTipos.TipoRes.Numerico9)
         End If
 
 

@@ -163,7 +163,7 @@ Partial Public Class CounterModificationForm
         ' Filters are assigned after every editor is registered, hidden ones included, so all six
         ' accept only numbers.
         mvcFoco.AsignarFiltrosEdicion(Me, Nothing, Nothing)
-        mvcFoco.AsignarModoEdicion(CapaUtil.zModTipos.TipoModoMto.Editar, True)
+        mvcFoco.AsignarModoEdicion(CapaUtil.zModTipos.TipoModoMto.Edicion, True)
 
 
         ' With a limit of 6 the largest value that can be typed is 999999; with 8 it is 99999999.

@@ -1577,7 +1577,7 @@ Partial Class CustomerForm
         Me.Importe_Cobrado_Albaranes.TabIndex = 39
         Me.Importe_Cobrado_Albaranes.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Importe_Cobrado_Albaranes.Value = Nothing
-        Me.Importe_Cobrado_Albaranes.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Importe_Cobrado_Albaranes.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Importe_Cobrado_Albaranes.VerFechaLimite = New Date(CType(0, Long))
         '
         'Deshabilitar_Sin_Empleado
@@ -1739,7 +1739,7 @@ Partial Class CustomerForm
         Me.Total_Credito_Pendiente.TabIndex = 5
         Me.Total_Credito_Pendiente.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Total_Credito_Pendiente.Value = Nothing
-        Me.Total_Credito_Pendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Total_Credito_Pendiente.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Total_Credito_Pendiente.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblImp_Pendiente_Facturar
@@ -1763,7 +1763,7 @@ Partial Class CustomerForm
         Me.Imp_Pendiente_Facturar.TabIndex = 3
         Me.Imp_Pendiente_Facturar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Imp_Pendiente_Facturar.Value = Nothing
-        Me.Imp_Pendiente_Facturar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Imp_Pendiente_Facturar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Imp_Pendiente_Facturar.VerFechaLimite = New Date(CType(0, Long))
         '
         'LblImp_Pendiente_Cobrar
@@ -1787,7 +1787,7 @@ Partial Class CustomerForm
         Me.Imp_Pendiente_Cobrar.TabIndex = 1
         Me.Imp_Pendiente_Cobrar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Imp_Pendiente_Cobrar.Value = Nothing
-        Me.Imp_Pendiente_Cobrar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.Imp_Pendiente_Cobrar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Imp_Pendiente_Cobrar.VerFechaLimite = New Date(CType(0, Long))
         '
         'BankTabPage
@@ -2208,7 +2208,7 @@ Partial Class CustomerForm
         Me.AccountingTotalLabel.TabIndex = 4
         Me.AccountingTotalLabel.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.AccountingTotalLabel.Value = Nothing
-        Me.AccountingTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.AccountingTotalLabel.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.AccountingTotalLabel.VerFechaLimite = New Date(CType(0, Long))
         '
         'DetailLabel1
@@ -2452,7 +2452,7 @@ Partial Class CustomerForm
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SaveToolButton, Me.ToolbarPrintButton, Me.ToolbarSaveButton, Me.ToolbarDeleteButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 643)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.MIV
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(958, 25)
         Me.MainToolStrip.TabIndex = 34
         Me.MainToolStrip.Text = "ToolStrip1"

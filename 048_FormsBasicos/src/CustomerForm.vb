@@ -50,16 +50,16 @@ Partial Public Class CustomerForm
         foco.Add(Nota_Ultimo_Pedido4_SDO)
         foco.Add(Nombre_Comercial)
         foco.Add(AliasEditor)
-        foco.Add(Descuento, TipoRes.resPorcentaje)
+        foco.Add(Descuento, TipoRes.Porcentaje)
         foco.Add(Cuenta_PGC)
         foco.Add(Tipo_Precio, , 1)
         foco.Add(E_Mail)
         ' Now is evaluated when this method runs, so the default registration date is the moment
         ' the fields are registered, not the moment of saving.
-        foco.Add(Fecha_Alta, TipoRes.resFechaMininoOrNull, Now)
+        foco.Add(Fecha_Alta, TipoRes.FechaCorta, Now)
         ' The minimum SQL date serves as the empty default for the birth date, as it does for the
         ' card expiry date below.
-        foco.Add(Fecha_Nacimiento, TipoRes.resFechaMininoOrNull, zSQL.FechaMinima())
+        foco.Add(Fecha_Nacimiento, TipoRes.FechaCorta, zSQL.FechaMinima())
 
         foco.Add(Tipo_Cliente)
         foco.Add(Cliente_Habitual)
@@ -68,20 +68,20 @@ Partial Public Class CustomerForm
         foco.Add(Enviar_Email_Publicidad)
 
         foco.Add(Numero_Identificacion_Local_TarjetasPrepago)
-        foco.Add(Imp_Max_Credito, TipoRes.resDecimal2)
+        foco.Add(Imp_Max_Credito, TipoRes.Precio)
         foco.Add(Credito)
         foco.Add(Avisar_Credito_Superado)
         foco.Add(No_Pend_Si_Credito_Superado)
-        foco.AddGrid(CustomerGrid, TipoRes.resActivo)
+        foco.AddGrid(CustomerGrid, TipoRes.GridEditable)
         ' Column names here are plain strings that must match the grid's column keys exactly.
         ' Renaming a grid column requires updating these strings too.
-        foco.AddGridR(CustomerGrid, "Codigo", TipoRes.resVacioOrNulo)
-        foco.AddGridR(CustomerGrid, "Linea", TipoRes.resVacioOrNulo)
+        foco.AddGridR(CustomerGrid, "Codigo", TipoRes.Ninguna)
+        foco.AddGridR(CustomerGrid, "Linea", TipoRes.Ninguna)
         foco.AddGridR(CustomerGrid, "Empleado")
         foco.AddGridR(CustomerGrid, "Nombre")
-        foco.AddGridR(CustomerGrid, "Limite_Credito_Diario", TipoRes.resDecimal2)
-        foco.AddGridR(CustomerGrid, "Fecha", TipoRes.resVacioOrNulo)
-        foco.AddGridR(CustomerGrid, "Importe", TipoRes.resVacioOrNulo)
+        foco.AddGridR(CustomerGrid, "Limite_Credito_Diario", TipoRes.Precio)
+        foco.AddGridR(CustomerGrid, "Fecha", TipoRes.Ninguna)
+        foco.AddGridR(CustomerGrid, "Importe", TipoRes.Ninguna)
 
         foco.Add(Emitir_Fra_Por_Empleado)
         foco.Add(Deshabilitar_Sin_Empleado)
@@ -95,7 +95,7 @@ Partial Public Class CustomerForm
         foco.Add(SEPA_Codigo_PaisTellaNoEditorTexto)
         foco.Add(SepaActiveCheck)
         foco.Add(SepaReferenceEditor)
-        foco.Add(SEPA_Fecha_MandatoTellaNoEditorFecha, TipoRes.resFechaMininoOrNull)
+        foco.Add(SEPA_Fecha_MandatoTellaNoEditorFecha, TipoRes.FechaCorta)
         foco.Add(ActiveCheck)
         foco.Add(Nombre_BancoTellaNoEditorTexto)
         foco.Add(Direccion_BancoTellaNoEditorTexto)
@@ -114,7 +114,7 @@ Partial Public Class CustomerForm
 
         foco.Add(Cliente_Inactivo)
         foco.Add(Motivo_Cliente_Inactivo)
-        foco.Add(Fecha_CaducidadTarjeta, TipoRes.resFechaMininoOrNull, zSQL.FechaMinima())
+        foco.Add(Fecha_CaducidadTarjeta, TipoRes.FechaCorta, zSQL.FechaMinima())
     End Sub
 
     Protected Overrides Sub TraducirFormulario()

@@ -621,7 +621,7 @@ Partial Class CustomerLiteForm
         Me.Imp_Pendiente_Cobrar.TabIndex = 456
         Me.Imp_Pendiente_Cobrar.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.Imp_Pendiente_Cobrar.Value = Nothing
-        Me.Imp_Pendiente_Cobrar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Importe
+        Me.Imp_Pendiente_Cobrar.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.Imp_Pendiente_Cobrar.VerFechaLimite = New Date(CType(0, Long))
         '
         'Cliente_Habitual

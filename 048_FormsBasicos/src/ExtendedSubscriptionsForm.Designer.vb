@@ -661,7 +661,7 @@ Partial Class ExtendedSubscriptionsForm
         Me.CancelButton5.ConHover = True
         Me.CancelButton5.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton5.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anular
+        Me.CancelButton5.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton5.Image = Nothing
         Me.CancelButton5.Location = New System.Drawing.Point(852, 175)
         Me.CancelButton5.Name = "BtnAnul5"
@@ -678,7 +678,7 @@ Partial Class ExtendedSubscriptionsForm
         Me.CancelButton4.ConHover = True
         Me.CancelButton4.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton4.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anular
+        Me.CancelButton4.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton4.Image = Nothing
         Me.CancelButton4.Location = New System.Drawing.Point(852, 142)
         Me.CancelButton4.Name = "BtnAnul4"
@@ -695,7 +695,7 @@ Partial Class ExtendedSubscriptionsForm
         Me.CancelButton3.ConHover = True
         Me.CancelButton3.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton3.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anular
+        Me.CancelButton3.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton3.Image = Nothing
         Me.CancelButton3.Location = New System.Drawing.Point(852, 109)
         Me.CancelButton3.Name = "BtnAnul3"
@@ -712,7 +712,7 @@ Partial Class ExtendedSubscriptionsForm
         Me.CancelButton2.ConHover = True
         Me.CancelButton2.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton2.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anular
+        Me.CancelButton2.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton2.Image = Nothing
         Me.CancelButton2.Location = New System.Drawing.Point(852, 76)
         Me.CancelButton2.Name = "BtnAnul2"
@@ -729,7 +729,7 @@ Partial Class ExtendedSubscriptionsForm
         Me.CancelButton1.ConHover = True
         Me.CancelButton1.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton1.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anular
+        Me.CancelButton1.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton1.Image = Nothing
         Me.CancelButton1.Location = New System.Drawing.Point(852, 43)
         Me.CancelButton1.Name = "BtnAnul1"
@@ -789,7 +789,7 @@ Partial Class ExtendedSubscriptionsForm
         Me.AddButton.ConHover = True
         Me.AddButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AddButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Nuevo
+        Me.AddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.AddButton.Image = Nothing
         Me.AddButton.Location = New System.Drawing.Point(852, 37)
         Me.AddButton.Name = "BtnAdd"

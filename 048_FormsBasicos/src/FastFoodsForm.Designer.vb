@@ -486,7 +486,7 @@ Partial Class FastFoodsForm
         Me.FixedClearAllButton.BackColor = System.Drawing.Color.Transparent
         Me.FixedClearAllButton.ConHover = True
         Me.FixedClearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FixedClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FixedClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FixedClearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FixedClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FixedClearAllButton.Image = Nothing
@@ -497,7 +497,7 @@ Partial Class FastFoodsForm
         Me.FixedClearAllButton.TabIndex = 62
         Me.FixedClearAllButton.Text = "Todo"
         Me.FixedClearAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FixedClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ejecutar
+        Me.FixedClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'zbtn_borrar_linea_fijos
         '
@@ -505,7 +505,7 @@ Partial Class FastFoodsForm
         Me.FixedClearLineButton.BackColor = System.Drawing.Color.Transparent
         Me.FixedClearLineButton.ConHover = True
         Me.FixedClearLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FixedClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FixedClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FixedClearLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FixedClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FixedClearLineButton.Image = Nothing
@@ -516,7 +516,7 @@ Partial Class FastFoodsForm
         Me.FixedClearLineButton.TabIndex = 61
         Me.FixedClearLineButton.Text = "Linea"
         Me.FixedClearLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FixedClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ejecutar
+        Me.FixedClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'zbtn_ifijos
         '
@@ -524,9 +524,9 @@ Partial Class FastFoodsForm
         Me.FixedInsertButton.BackColor = System.Drawing.Color.Transparent
         Me.FixedInsertButton.ConHover = True
         Me.FixedInsertButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FixedInsertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FixedInsertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FixedInsertButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FixedInsertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar_Fila
+        Me.FixedInsertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.FixedInsertButton.Image = Nothing
         Me.FixedInsertButton.Location = New System.Drawing.Point(522, 3)
         Me.FixedInsertButton.Name = "zbtn_ifijos"
@@ -535,7 +535,7 @@ Partial Class FastFoodsForm
         Me.FixedInsertButton.TabIndex = 60
         Me.FixedInsertButton.Text = Nothing
         Me.FixedInsertButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FixedInsertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar_Fila
+        Me.FixedInsertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_ufijo
         '
@@ -543,9 +543,9 @@ Partial Class FastFoodsForm
         Me.FixedUpButton.BackColor = System.Drawing.Color.Transparent
         Me.FixedUpButton.ConHover = True
         Me.FixedUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FixedUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FixedUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FixedUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FixedUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir_Fila
+        Me.FixedUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.FixedUpButton.Image = Nothing
         Me.FixedUpButton.Location = New System.Drawing.Point(522, 181)
         Me.FixedUpButton.Name = "zbtn_ufijo"
@@ -554,7 +554,7 @@ Partial Class FastFoodsForm
         Me.FixedUpButton.TabIndex = 59
         Me.FixedUpButton.Text = Nothing
         Me.FixedUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FixedUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir_Fila
+        Me.FixedUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'zbtn_sfijo
         '
@@ -562,9 +562,9 @@ Partial Class FastFoodsForm
         Me.FixedRemoveButton.BackColor = System.Drawing.Color.Transparent
         Me.FixedRemoveButton.ConHover = True
         Me.FixedRemoveButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FixedRemoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FixedRemoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FixedRemoveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FixedRemoveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.FixedRemoveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FixedRemoveButton.Image = Nothing
         Me.FixedRemoveButton.Location = New System.Drawing.Point(522, 151)
         Me.FixedRemoveButton.Name = "zbtn_sfijo"
@@ -573,7 +573,7 @@ Partial Class FastFoodsForm
         Me.FixedRemoveButton.TabIndex = 58
         Me.FixedRemoveButton.Text = Nothing
         Me.FixedRemoveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FixedRemoveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Buscar
+        Me.FixedRemoveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_afijos
         '
@@ -581,9 +581,9 @@ Partial Class FastFoodsForm
         Me.FixedAddButton.BackColor = System.Drawing.Color.Transparent
         Me.FixedAddButton.ConHover = True
         Me.FixedAddButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FixedAddButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FixedAddButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FixedAddButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FixedAddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Añadir_Fila
+        Me.FixedAddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.FixedAddButton.Image = Nothing
         Me.FixedAddButton.Location = New System.Drawing.Point(522, 33)
         Me.FixedAddButton.Name = "zbtn_afijos"
@@ -592,7 +592,7 @@ Partial Class FastFoodsForm
         Me.FixedAddButton.TabIndex = 57
         Me.FixedAddButton.Text = Nothing
         Me.FixedAddButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FixedAddButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir_Fila
+        Me.FixedAddButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ug_lineas_fijas
         '
@@ -729,7 +729,7 @@ Partial Class FastFoodsForm
         Me.VariableClearAllButton.BackColor = System.Drawing.Color.Transparent
         Me.VariableClearAllButton.ConHover = True
         Me.VariableClearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VariableClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.VariableClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.VariableClearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VariableClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.VariableClearAllButton.Image = Nothing
@@ -740,7 +740,7 @@ Partial Class FastFoodsForm
         Me.VariableClearAllButton.TabIndex = 68
         Me.VariableClearAllButton.Text = "Todo"
         Me.VariableClearAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VariableClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ejecutar
+        Me.VariableClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'zbtn_borrar_linea_variables
         '
@@ -748,7 +748,7 @@ Partial Class FastFoodsForm
         Me.VariableClearLineButton.BackColor = System.Drawing.Color.Transparent
         Me.VariableClearLineButton.ConHover = True
         Me.VariableClearLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VariableClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.VariableClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.VariableClearLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VariableClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.VariableClearLineButton.Image = Nothing
@@ -759,7 +759,7 @@ Partial Class FastFoodsForm
         Me.VariableClearLineButton.TabIndex = 67
         Me.VariableClearLineButton.Text = "Linea"
         Me.VariableClearLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VariableClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ejecutar
+        Me.VariableClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'zbtn_ivariables
         '
@@ -767,9 +767,9 @@ Partial Class FastFoodsForm
         Me.VariableInsertButton.BackColor = System.Drawing.Color.Transparent
         Me.VariableInsertButton.ConHover = True
         Me.VariableInsertButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VariableInsertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.VariableInsertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.VariableInsertButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VariableInsertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar_Fila
+        Me.VariableInsertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.VariableInsertButton.Image = Nothing
         Me.VariableInsertButton.Location = New System.Drawing.Point(522, 3)
         Me.VariableInsertButton.Name = "zbtn_ivariables"
@@ -778,7 +778,7 @@ Partial Class FastFoodsForm
         Me.VariableInsertButton.TabIndex = 66
         Me.VariableInsertButton.Text = Nothing
         Me.VariableInsertButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VariableInsertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar_Fila
+        Me.VariableInsertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_uvariables
         '
@@ -786,9 +786,9 @@ Partial Class FastFoodsForm
         Me.VariableUpButton.BackColor = System.Drawing.Color.Transparent
         Me.VariableUpButton.ConHover = True
         Me.VariableUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VariableUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.VariableUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.VariableUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VariableUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir_Fila
+        Me.VariableUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.VariableUpButton.Image = Nothing
         Me.VariableUpButton.Location = New System.Drawing.Point(522, 157)
         Me.VariableUpButton.Name = "zbtn_uvariables"
@@ -797,7 +797,7 @@ Partial Class FastFoodsForm
         Me.VariableUpButton.TabIndex = 65
         Me.VariableUpButton.Text = Nothing
         Me.VariableUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VariableUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir_Fila
+        Me.VariableUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'zbtn_svariables
         '
@@ -805,9 +805,9 @@ Partial Class FastFoodsForm
         Me.VariableRemoveButton.BackColor = System.Drawing.Color.Transparent
         Me.VariableRemoveButton.ConHover = True
         Me.VariableRemoveButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VariableRemoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.VariableRemoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.VariableRemoveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VariableRemoveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.VariableRemoveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.VariableRemoveButton.Image = Nothing
         Me.VariableRemoveButton.Location = New System.Drawing.Point(522, 127)
         Me.VariableRemoveButton.Name = "zbtn_svariables"
@@ -816,7 +816,7 @@ Partial Class FastFoodsForm
         Me.VariableRemoveButton.TabIndex = 64
         Me.VariableRemoveButton.Text = Nothing
         Me.VariableRemoveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VariableRemoveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Buscar
+        Me.VariableRemoveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_avariables
         '
@@ -824,9 +824,9 @@ Partial Class FastFoodsForm
         Me.VariableAddButton.BackColor = System.Drawing.Color.Transparent
         Me.VariableAddButton.ConHover = True
         Me.VariableAddButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VariableAddButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.VariableAddButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.VariableAddButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VariableAddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Añadir_Fila
+        Me.VariableAddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.VariableAddButton.Image = Nothing
         Me.VariableAddButton.Location = New System.Drawing.Point(522, 33)
         Me.VariableAddButton.Name = "zbtn_avariables"
@@ -835,7 +835,7 @@ Partial Class FastFoodsForm
         Me.VariableAddButton.TabIndex = 63
         Me.VariableAddButton.Text = Nothing
         Me.VariableAddButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VariableAddButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir_Fila
+        Me.VariableAddButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ug_lineas_variables
         '
@@ -964,7 +964,7 @@ Partial Class FastFoodsForm
         Me.DepartmentsPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentsPluContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Rectangulo
-        Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SeleccionMultiple
+        Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'zcont_plus
         '
@@ -993,7 +993,7 @@ Partial Class FastFoodsForm
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
         Me.PlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Rectangulo
-        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SeleccionMultiple
+        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'btn_departamentos
         '
@@ -1082,10 +1082,10 @@ Partial Class FastFoodsForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Azul
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Combinado
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(591, 46)
         Me.Calculator.MargenDer = 3
@@ -1150,9 +1150,9 @@ Partial Class FastFoodsForm
         Me.FamilyInsertButton.BackColor = System.Drawing.Color.Transparent
         Me.FamilyInsertButton.ConHover = True
         Me.FamilyInsertButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FamilyInsertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FamilyInsertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FamilyInsertButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FamilyInsertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar_Fila
+        Me.FamilyInsertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.FamilyInsertButton.Image = Nothing
         Me.FamilyInsertButton.Location = New System.Drawing.Point(225, 7)
         Me.FamilyInsertButton.Name = "zbtn_if"
@@ -1161,7 +1161,7 @@ Partial Class FastFoodsForm
         Me.FamilyInsertButton.TabIndex = 79
         Me.FamilyInsertButton.Text = Nothing
         Me.FamilyInsertButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FamilyInsertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar_Fila
+        Me.FamilyInsertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_af
         '
@@ -1169,9 +1169,9 @@ Partial Class FastFoodsForm
         Me.FamilyAddButton.BackColor = System.Drawing.Color.Transparent
         Me.FamilyAddButton.ConHover = True
         Me.FamilyAddButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FamilyAddButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FamilyAddButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FamilyAddButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FamilyAddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Añadir_Fila
+        Me.FamilyAddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.FamilyAddButton.Image = Nothing
         Me.FamilyAddButton.Location = New System.Drawing.Point(225, 48)
         Me.FamilyAddButton.Name = "zbtn_af"
@@ -1180,7 +1180,7 @@ Partial Class FastFoodsForm
         Me.FamilyAddButton.TabIndex = 80
         Me.FamilyAddButton.Text = Nothing
         Me.FamilyAddButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FamilyAddButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir_Fila
+        Me.FamilyAddButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_ia
         '
@@ -1188,9 +1188,9 @@ Partial Class FastFoodsForm
         Me.ArticleInsertButton.BackColor = System.Drawing.Color.Transparent
         Me.ArticleInsertButton.ConHover = True
         Me.ArticleInsertButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ArticleInsertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.ArticleInsertButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ArticleInsertButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ArticleInsertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar_Fila
+        Me.ArticleInsertButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.ArticleInsertButton.Image = Nothing
         Me.ArticleInsertButton.Location = New System.Drawing.Point(714, 7)
         Me.ArticleInsertButton.Name = "zbtn_ia"
@@ -1199,7 +1199,7 @@ Partial Class FastFoodsForm
         Me.ArticleInsertButton.TabIndex = 81
         Me.ArticleInsertButton.Text = Nothing
         Me.ArticleInsertButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ArticleInsertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar_Fila
+        Me.ArticleInsertButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_aa
         '
@@ -1207,9 +1207,9 @@ Partial Class FastFoodsForm
         Me.ArticleAddButton.BackColor = System.Drawing.Color.Transparent
         Me.ArticleAddButton.ConHover = True
         Me.ArticleAddButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ArticleAddButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.ArticleAddButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ArticleAddButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ArticleAddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Añadir_Fila
+        Me.ArticleAddButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.ArticleAddButton.Image = Nothing
         Me.ArticleAddButton.Location = New System.Drawing.Point(714, 48)
         Me.ArticleAddButton.Name = "zbtn_aa"
@@ -1218,7 +1218,7 @@ Partial Class FastFoodsForm
         Me.ArticleAddButton.TabIndex = 82
         Me.ArticleAddButton.Text = Nothing
         Me.ArticleAddButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ArticleAddButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir_Fila
+        Me.ArticleAddButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_da
         '
@@ -1226,9 +1226,9 @@ Partial Class FastFoodsForm
         Me.ArticleDownButton.BackColor = System.Drawing.Color.Transparent
         Me.ArticleDownButton.ConHover = True
         Me.ArticleDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ArticleDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.ArticleDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ArticleDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ArticleDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.ArticleDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ArticleDownButton.Image = Nothing
         Me.ArticleDownButton.Location = New System.Drawing.Point(714, 167)
         Me.ArticleDownButton.Name = "zbtn_da"
@@ -1237,7 +1237,7 @@ Partial Class FastFoodsForm
         Me.ArticleDownButton.TabIndex = 83
         Me.ArticleDownButton.Text = Nothing
         Me.ArticleDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ArticleDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Buscar
+        Me.ArticleDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_ua
         '
@@ -1245,9 +1245,9 @@ Partial Class FastFoodsForm
         Me.ArticleUpButton.BackColor = System.Drawing.Color.Transparent
         Me.ArticleUpButton.ConHover = True
         Me.ArticleUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ArticleUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.ArticleUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.ArticleUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ArticleUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir_Fila
+        Me.ArticleUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ArticleUpButton.Image = Nothing
         Me.ArticleUpButton.Location = New System.Drawing.Point(714, 208)
         Me.ArticleUpButton.Name = "zbtn_ua"
@@ -1256,7 +1256,7 @@ Partial Class FastFoodsForm
         Me.ArticleUpButton.TabIndex = 84
         Me.ArticleUpButton.Text = Nothing
         Me.ArticleUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ArticleUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir_Fila
+        Me.ArticleUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'zbtn_sf
         '
@@ -1264,9 +1264,9 @@ Partial Class FastFoodsForm
         Me.FamilyRemoveButton.BackColor = System.Drawing.Color.Transparent
         Me.FamilyRemoveButton.ConHover = True
         Me.FamilyRemoveButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FamilyRemoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FamilyRemoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FamilyRemoveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FamilyRemoveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.FamilyRemoveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FamilyRemoveButton.Image = Nothing
         Me.FamilyRemoveButton.Location = New System.Drawing.Point(225, 167)
         Me.FamilyRemoveButton.Name = "zbtn_sf"
@@ -1275,7 +1275,7 @@ Partial Class FastFoodsForm
         Me.FamilyRemoveButton.TabIndex = 85
         Me.FamilyRemoveButton.Text = Nothing
         Me.FamilyRemoveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FamilyRemoveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Buscar
+        Me.FamilyRemoveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_uf
         '
@@ -1283,9 +1283,9 @@ Partial Class FastFoodsForm
         Me.FamilyUpButton.BackColor = System.Drawing.Color.Transparent
         Me.FamilyUpButton.ConHover = True
         Me.FamilyUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FamilyUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EmpresaGrupo
+        Me.FamilyUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Personalizado
         Me.FamilyUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FamilyUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Subir_Fila
+        Me.FamilyUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.FamilyUpButton.Image = Nothing
         Me.FamilyUpButton.Location = New System.Drawing.Point(225, 208)
         Me.FamilyUpButton.Name = "zbtn_uf"
@@ -1294,7 +1294,7 @@ Partial Class FastFoodsForm
         Me.FamilyUpButton.TabIndex = 86
         Me.FamilyUpButton.Text = Nothing
         Me.FamilyUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FamilyUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Subir_Fila
+        Me.FamilyUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'Panel1
         '

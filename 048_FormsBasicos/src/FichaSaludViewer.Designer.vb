@@ -187,7 +187,7 @@ Partial Class FichaSaludViewer
         Me.SaveButton.TabIndex = 19
         Me.SaveButton.Text = "GRABAR"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.grabar
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'KeyboardButton
         '
@@ -241,7 +241,7 @@ Partial Class FichaSaludViewer
         Me.AcceptButton.TabIndex = 16
         Me.AcceptButton.Text = "ACEPTAR"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.grabar
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Guardar
         '
         'HelpButton
         '
@@ -341,7 +341,7 @@ Partial Class FichaSaludViewer
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2010
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anterior
         Me.PreviousButton.Image = Nothing
@@ -352,7 +352,7 @@ Partial Class FichaSaludViewer
         Me.PreviousButton.TabIndex = 72
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.anterior
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Retroceder
         '
         'NextButton
         '
@@ -360,7 +360,7 @@ Partial Class FichaSaludViewer
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2010
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Office2003
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Siguiente
         Me.NextButton.Image = Nothing
@@ -371,7 +371,7 @@ Partial Class FichaSaludViewer
         Me.NextButton.TabIndex = 18
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.siguiente
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Avanzar
         '
         'FichaValueLabel
         '

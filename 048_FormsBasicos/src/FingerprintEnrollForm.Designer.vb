@@ -119,7 +119,7 @@ Partial Class FingerprintEnrollForm
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Disquete
+        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GUARDAR
         Me.SaveButton.Image = Nothing
         Me.SaveButton.Location = New System.Drawing.Point(280, 12)
         Me.SaveButton.Name = "Grabar"
@@ -137,7 +137,7 @@ Partial Class FingerprintEnrollForm
         Me.DeleteButton.ConHover = True
         Me.DeleteButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeleteButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Papelera
+        Me.DeleteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.DeleteButton.Image = Nothing
         Me.DeleteButton.Location = New System.Drawing.Point(147, 12)
         Me.DeleteButton.Name = "Borrar"
@@ -146,7 +146,7 @@ Partial Class FingerprintEnrollForm
         Me.DeleteButton.TabIndex = 94
         Me.DeleteButton.Text = "Borrar Huella"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinConfirmacion
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CancelButton
         '
@@ -155,7 +155,7 @@ Partial Class FingerprintEnrollForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SalirPuerta
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Salir
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(14, 12)
         Me.CancelButton.Name = "Cancelar"

@@ -278,7 +278,7 @@ Partial Class FormArticulosIdiomas
         Me.BottomToolStrip.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 620)
         Me.BottomToolStrip.Name = "tsInferior"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Blue
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Azul
         Me.BottomToolStrip.Size = New System.Drawing.Size(988, 23)
         Me.BottomToolStrip.TabIndex = 388
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -107,7 +107,7 @@ Partial Class GraphicArticleProfileForm
         Me.ExitButton.TabIndex = 0
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cerrar
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'ApplyToRowButton
         '
@@ -116,7 +116,7 @@ Partial Class GraphicArticleProfileForm
         Me.ApplyToRowButton.ConHover = True
         Me.ApplyToRowButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ApplyToRowButton.Enabled = False
-        Me.ApplyToRowButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.ApplyToRowButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.ApplyToRowButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ApplyToRowButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ApplyToRowButton.Image = Nothing
@@ -127,7 +127,7 @@ Partial Class GraphicArticleProfileForm
         Me.ApplyToRowButton.TabIndex = 6
         Me.ApplyToRowButton.Text = "Aplicar a Fila"
         Me.ApplyToRowButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ApplyToRowButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.ApplyToRowButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ApplyToColumnButton
         '
@@ -136,7 +136,7 @@ Partial Class GraphicArticleProfileForm
         Me.ApplyToColumnButton.ConHover = True
         Me.ApplyToColumnButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ApplyToColumnButton.Enabled = False
-        Me.ApplyToColumnButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.ApplyToColumnButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.ApplyToColumnButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ApplyToColumnButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ApplyToColumnButton.Image = Nothing
@@ -147,7 +147,7 @@ Partial Class GraphicArticleProfileForm
         Me.ApplyToColumnButton.TabIndex = 7
         Me.ApplyToColumnButton.Text = "Aplicar a Columna"
         Me.ApplyToColumnButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ApplyToColumnButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.ApplyToColumnButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'BackgroundColorButton
         '
@@ -155,7 +155,7 @@ Partial Class GraphicArticleProfileForm
         Me.BackgroundColorButton.BackColor = System.Drawing.Color.Transparent
         Me.BackgroundColorButton.ConHover = True
         Me.BackgroundColorButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.BackgroundColorButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.BackgroundColorButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.BackgroundColorButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.BackgroundColorButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.BackgroundColorButton.Image = Nothing
@@ -166,7 +166,7 @@ Partial Class GraphicArticleProfileForm
         Me.BackgroundColorButton.TabIndex = 8
         Me.BackgroundColorButton.Text = "Color Fondo"
         Me.BackgroundColorButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BackgroundColorButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.BackgroundColorButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TextColorButton
         '
@@ -174,7 +174,7 @@ Partial Class GraphicArticleProfileForm
         Me.TextColorButton.BackColor = System.Drawing.Color.Transparent
         Me.TextColorButton.ConHover = True
         Me.TextColorButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TextColorButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.TextColorButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.TextColorButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TextColorButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.TextColorButton.Image = Nothing
@@ -185,7 +185,7 @@ Partial Class GraphicArticleProfileForm
         Me.TextColorButton.TabIndex = 9
         Me.TextColorButton.Text = "Color Letra"
         Me.TextColorButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.TextColorButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.TextColorButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'InsertItemsButton
         '
@@ -193,7 +193,7 @@ Partial Class GraphicArticleProfileForm
         Me.InsertItemsButton.BackColor = System.Drawing.Color.Transparent
         Me.InsertItemsButton.ConHover = True
         Me.InsertItemsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.InsertItemsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.InsertItemsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.InsertItemsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InsertItemsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.InsertItemsButton.Image = Nothing
@@ -204,7 +204,7 @@ Partial Class GraphicArticleProfileForm
         Me.InsertItemsButton.TabIndex = 10
         Me.InsertItemsButton.Text = "Insertar Artículos"
         Me.InsertItemsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InsertItemsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.InsertItemsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DeleteItemsButton
         '
@@ -212,7 +212,7 @@ Partial Class GraphicArticleProfileForm
         Me.DeleteItemsButton.BackColor = System.Drawing.Color.Transparent
         Me.DeleteItemsButton.ConHover = True
         Me.DeleteItemsButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeleteItemsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.DeleteItemsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.DeleteItemsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeleteItemsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.DeleteItemsButton.Image = Nothing
@@ -223,7 +223,7 @@ Partial Class GraphicArticleProfileForm
         Me.DeleteItemsButton.TabIndex = 11
         Me.DeleteItemsButton.Text = "Borrar Artículo"
         Me.DeleteItemsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteItemsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.DeleteItemsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ApplyTemplateButton
         '
@@ -231,7 +231,7 @@ Partial Class GraphicArticleProfileForm
         Me.ApplyTemplateButton.BackColor = System.Drawing.Color.Transparent
         Me.ApplyTemplateButton.ConHover = True
         Me.ApplyTemplateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ApplyTemplateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.ApplyTemplateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.ApplyTemplateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ApplyTemplateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ApplyTemplateButton.Image = Nothing
@@ -242,7 +242,7 @@ Partial Class GraphicArticleProfileForm
         Me.ApplyTemplateButton.TabIndex = 15
         Me.ApplyTemplateButton.Text = "Aplicar Plantilla"
         Me.ApplyTemplateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ApplyTemplateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.ApplyTemplateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DeleteDepartmentButton
         '
@@ -250,7 +250,7 @@ Partial Class GraphicArticleProfileForm
         Me.DeleteDepartmentButton.BackColor = System.Drawing.Color.Transparent
         Me.DeleteDepartmentButton.ConHover = True
         Me.DeleteDepartmentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeleteDepartmentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.DeleteDepartmentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.DeleteDepartmentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DeleteDepartmentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.DeleteDepartmentButton.Image = Nothing
@@ -261,7 +261,7 @@ Partial Class GraphicArticleProfileForm
         Me.DeleteDepartmentButton.TabIndex = 18
         Me.DeleteDepartmentButton.Text = "Borrar Departamento"
         Me.DeleteDepartmentButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteDepartmentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.DeleteDepartmentButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ItemOptionsPanel
         '
@@ -304,7 +304,7 @@ Partial Class GraphicArticleProfileForm
         Me.GetTemplateButton.BackColor = System.Drawing.Color.Transparent
         Me.GetTemplateButton.ConHover = True
         Me.GetTemplateButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.GetTemplateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.GetTemplateButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.GetTemplateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.GetTemplateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.GetTemplateButton.Image = Nothing
@@ -315,7 +315,7 @@ Partial Class GraphicArticleProfileForm
         Me.GetTemplateButton.TabIndex = 23
         Me.GetTemplateButton.Text = "Obtener Plantilla"
         Me.GetTemplateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.GetTemplateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.GetTemplateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupBox1
         '
@@ -408,7 +408,7 @@ Partial Class GraphicArticleProfileForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Informacion
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(6, 7)
         Me.HelpButton.Name = "TellaNoBotonAyuda"
@@ -417,7 +417,7 @@ Partial Class GraphicArticleProfileForm
         Me.HelpButton.TabIndex = 20
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Conocimiento
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'LoadSaveButton
         '
@@ -435,7 +435,7 @@ Partial Class GraphicArticleProfileForm
         Me.LoadSaveButton.TabIndex = 18
         Me.LoadSaveButton.Text = "Cargar"
         Me.LoadSaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadSaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.LoadSaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'CurrentPluPanel
         '
@@ -501,7 +501,7 @@ Partial Class GraphicArticleProfileForm
         Me.AutoPositionButton.BackColor = System.Drawing.Color.Transparent
         Me.AutoPositionButton.ConHover = True
         Me.AutoPositionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AutoPositionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.ConBordesRedondeados
+        Me.AutoPositionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Redondeado
         Me.AutoPositionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.AutoPositionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.AutoPositionButton.Image = Nothing
@@ -512,7 +512,7 @@ Partial Class GraphicArticleProfileForm
         Me.AutoPositionButton.TabIndex = 29
         Me.AutoPositionButton.Text = "Posición" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Automática"
         Me.AutoPositionButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AutoPositionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGrisSmall
+        Me.AutoPositionButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AutoPositionPanel
         '
@@ -609,7 +609,7 @@ Partial Class GraphicArticleProfileForm
         Me.MainPluContainer.TamanyoBordePLUs = 1
         Me.MainPluContainer.Text = "ZContenedorPLUs1"
         Me.MainPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Normal
-        Me.MainPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SelecciónDoble
+        Me.MainPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'Departamentos
         '
@@ -640,7 +640,7 @@ Partial Class GraphicArticleProfileForm
         Me.Departamentos.TamanyoBordePLUs = 1
         Me.Departamentos.Text = "ZContenedorPLUs1"
         Me.Departamentos.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Normal
-        Me.Departamentos.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SelecciónDoble
+        Me.Departamentos.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'InsertionPluContainer
         '
@@ -673,7 +673,7 @@ Partial Class GraphicArticleProfileForm
         Me.InsertionPluContainer.Text = "ZContenedorPLUs1"
         Me.InsertionPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Normal
         Me.InsertionPluContainer.Visible = False
-        Me.InsertionPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SelecciónDoble
+        Me.InsertionPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'Panel2
         '

@@ -193,7 +193,7 @@ Partial Class GraphicsAssignmentForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.TipoAyuda
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(302, 9)
         Me.HelpButton.Name = "btn_ayuda"
@@ -220,7 +220,7 @@ Partial Class GraphicsAssignmentForm
         Me.ClearScreenButton.TabIndex = 95
         Me.ClearScreenButton.Text = "Borrar Pantalla"
         Me.ClearScreenButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'RefreshButton
         '
@@ -229,7 +229,7 @@ Partial Class GraphicsAssignmentForm
         Me.RefreshButton.ConHover = True
         Me.RefreshButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.RefreshButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RefreshButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar
+        Me.RefreshButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.RefreshButton.Image = Nothing
         Me.RefreshButton.Location = New System.Drawing.Point(818, 9)
         Me.RefreshButton.Name = "btn_actualizar"

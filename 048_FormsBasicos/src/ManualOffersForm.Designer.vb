@@ -103,7 +103,7 @@ Partial Class ManualOffersForm
         Me.ClearScreenButton.TabIndex = 28
         Me.ClearScreenButton.Text = "BORRAR PANTALLA"
         Me.ClearScreenButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ClearScreenButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -130,7 +130,7 @@ Partial Class ManualOffersForm
         Me.UpdateButton.ConHover = True
         Me.UpdateButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UpdateButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpdateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar
+        Me.UpdateButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.UpdateButton.Image = Nothing
         Me.UpdateButton.Location = New System.Drawing.Point(369, 30)
         Me.UpdateButton.Name = "btn_actualizar"
@@ -139,7 +139,7 @@ Partial Class ManualOffersForm
         Me.UpdateButton.TabIndex = 26
         Me.UpdateButton.Text = "ACTUALIZAR"
         Me.UpdateButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Actualizar
+        Me.UpdateButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '

@@ -97,7 +97,7 @@ Partial Class MassPriceForm
         Me.AcceptButton.TabIndex = 71
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.CancelarNaranja
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'CancelButton
         '
@@ -351,7 +351,7 @@ Partial Class MassPriceForm
         Me.KeyboardButton.ConHover = True
         Me.KeyboardButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.KeyboardButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Teclado
+        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.KeyboardButton.Image = Nothing
         Me.KeyboardButton.Location = New System.Drawing.Point(105, 5)
         Me.KeyboardButton.Name = "btn_Teclado"
@@ -360,7 +360,7 @@ Partial Class MassPriceForm
         Me.KeyboardButton.TabIndex = 112
         Me.KeyboardButton.Text = "Teclado"
         Me.KeyboardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Teclado
+        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'MassPriceForm
         '

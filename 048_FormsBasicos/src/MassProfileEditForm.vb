@@ -41,173 +41,173 @@ Public Class MassProfileEditForm
         Me.keyboard.zEnlazarFormularioATeclado(Me)
 
         ' The 0 and 999 given here match the initial values the designer sets on these editors.
-        focusControl.Add(Me.TermEditor, TipoRes.enterononeg, 0, Nothing)
+        focusControl.Add(Me.TermEditor, TipoRes.Numerico9, 0, Nothing)
 
         focusControl.Add(Me.StartDepartmentEditor, TipoRes.entero, 0, Nothing)
 
         focusControl.Add(Me.EndDepartmentEditor, TipoRes.entero, 999, Nothing)
 
-        focusControl.Add(Me.AllFieldsCheck, TipoRes.alfanumerico, Nothing, Nothing)
+        focusControl.Add(Me.AllFieldsCheck, TipoRes.Ninguna, Nothing, Nothing)
 
-        focusControl.Add(Me.PriceOnlyCheck, TipoRes.alfanumerico, Nothing, Nothing)
+        focusControl.Add(Me.PriceOnlyCheck, TipoRes.Ninguna, Nothing, Nothing)
 
-        focusControl.AddGrid(Me.ArticleGrid, TipoRes.chk, Nothing)
+        focusControl.AddGrid(Me.ArticleGrid, TipoRes.GridEditable, Nothing)
         Dim restriction As CapaUtil.zClsRestriccion
         Try
             For Each column As DataColumn In Me.ArticleProfilesDataSet.Articulos_Perfil.Columns
 
-                If column.DataType Is GetType(String) Then focusControl.AddGridR(Me.ArticleGrid, column.ColumnName, TipoRes.alfanumerico, "", Nothing)
+                If column.DataType Is GetType(String) Then focusControl.AddGridR(Me.ArticleGrid, column.ColumnName, TipoRes.Ninguna, "", Nothing)
             Next
         Catch ex As Exception
         End Try
         ' The String loop above has already registered this column as alphanumeric. This later
         ' call makes it read-only, and the gray back color shows that in the grid.
-        focusControl.AddGridR(Me.ArticleGrid, "Cod_Articulo", TipoRes.sololectura, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Cod_Articulo", TipoRes.ColumnaNoEditable, Nothing, Nothing)
         Me.ArticleGrid.DisplayLayout.Bands(0).Columns("Cod_Articulo").CellAppearance.BackColor = System.Drawing.Color.LightGray
 
-        focusControl.AddGridR(Me.ArticleGrid, "Descripcion", TipoRes.sololectura, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Descripcion", TipoRes.ColumnaNoEditable, Nothing, Nothing)
         Me.ArticleGrid.DisplayLayout.Bands(0).Columns("Descripcion").CellAppearance.BackColor = System.Drawing.Color.LightGray
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2", TipoRes.Precio, Nothing, Nothing)
 
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_2", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_2", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_3", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_3", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_4", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_4", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_5", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_5", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_6", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_6", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_7", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_7", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_8", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_8", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_9", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP1_Proporcion_9", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_2", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_2", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_3", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_3", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_4", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_4", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_5", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_5", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_6", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_6", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_7", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_7", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_8", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_8", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_9", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP2_Proporcion_9", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_2", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_2", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_3", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_3", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_4", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_4", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_5", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_5", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_6", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_6", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_7", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_7", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_8", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_8", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_9", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP3_Proporcion_9", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_2", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_2", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_3", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_3", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_4", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_4", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_5", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_5", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_6", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_6", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_7", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_7", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_8", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_8", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_9", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP4_Proporcion_9", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_2", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_2", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_3", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_3", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_4", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_4", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_5", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_5", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_6", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_6", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_7", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_7", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_8", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_8", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_9", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "PVP5_Proporcion_9", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_1", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_1", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_2", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_2", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_3", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_3", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_4", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_4", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_5", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Base_Combinado_5", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_1", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_1", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_2", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_2", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_3", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_3", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_4", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_4", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_5", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Precio_Aux_Combinado_5", TipoRes.Precio, Nothing, Nothing)
 
-        focusControl.AddGridR(Me.ArticleGrid, "Coste_Manual", TipoRes.euros, Nothing, Nothing)
+        focusControl.AddGridR(Me.ArticleGrid, "Coste_Manual", TipoRes.Precio, Nothing, Nothing)
         ' The sale discount and sale price columns get edit rules only when this feature is on.
         If FeatureFlags.FuncionesConRebajas() Then
-            focusControl.AddGridR(Me.ArticleGrid, "Dto_Rebajas_1", TipoRes.decimal1, Nothing, Nothing)
-            focusControl.AddGridR(Me.ArticleGrid, "Dto_Rebajas_2", TipoRes.decimal1, Nothing, Nothing)
-            focusControl.AddGridR(Me.ArticleGrid, "Dto_Rebajas_3", TipoRes.decimal1, Nothing, Nothing)
-            focusControl.AddGridR(Me.ArticleGrid, "Precio_Rebajas_1", TipoRes.euros, Nothing, Nothing)
-            focusControl.AddGridR(Me.ArticleGrid, "Precio_Rebajas_2", TipoRes.euros, Nothing, Nothing)
-            focusControl.AddGridR(Me.ArticleGrid, "Precio_Rebajas_3", TipoRes.euros, Nothing, Nothing)
+            focusControl.AddGridR(Me.ArticleGrid, "Dto_Rebajas_1", TipoRes.Unidades, Nothing, Nothing)
+            focusControl.AddGridR(Me.ArticleGrid, "Dto_Rebajas_2", TipoRes.Unidades, Nothing, Nothing)
+            focusControl.AddGridR(Me.ArticleGrid, "Dto_Rebajas_3", TipoRes.Unidades, Nothing, Nothing)
+            focusControl.AddGridR(Me.ArticleGrid, "Precio_Rebajas_1", TipoRes.Precio, Nothing, Nothing)
+            focusControl.AddGridR(Me.ArticleGrid, "Precio_Rebajas_2", TipoRes.Precio, Nothing, Nothing)
+            focusControl.AddGridR(Me.ArticleGrid, "Precio_Rebajas_3", TipoRes.Precio, Nothing, Nothing)
         End If
 
         ' The three points columns below share this restriction: six digits and no currency
         ' symbol, even though they are registered as alphanumeric. Puntos_Por_Cada_X_Importe uses
         ' plain euros instead.
-        restriction = New CapaUtil.zClsRestriccion(TipoRes.euros6digitos)
+        restriction = New CapaUtil.zClsRestriccion(TipoRes.PrecioCalculoPreciso)
 
         restriction.MostrarMoneda = False
 
         If ClientSettingsHost.GeneralSettings.Activar_Fidelizacion Then
 
-            focusControl.AddGridR(Me.ArticleGrid, "Puntos_Extras", TipoRes.alfanumerico, Nothing, restriction)
-            focusControl.AddGridR(Me.ArticleGrid, "Puntos_Por_Cada_X_Importe", TipoRes.euros, Nothing, Nothing)
-            focusControl.AddGridR(Me.ArticleGrid, "Puntos_Regalar_Y_Puntos", TipoRes.alfanumerico, Nothing, restriction)
-            focusControl.AddGridR(Me.ArticleGrid, "Puntos_Necesarios_Art_Regalo", TipoRes.alfanumerico, Nothing, restriction)
+            focusControl.AddGridR(Me.ArticleGrid, "Puntos_Extras", TipoRes.Ninguna, Nothing, restriction)
+            focusControl.AddGridR(Me.ArticleGrid, "Puntos_Por_Cada_X_Importe", TipoRes.Precio, Nothing, Nothing)
+            focusControl.AddGridR(Me.ArticleGrid, "Puntos_Regalar_Y_Puntos", TipoRes.Ninguna, Nothing, restriction)
+            focusControl.AddGridR(Me.ArticleGrid, "Puntos_Necesarios_Art_Regalo", TipoRes.Ninguna, Nothing, restriction)
 
         End If
 
         Me.focusControl.AsignarFiltrosEdicion(Me, Nothing, Nothing)
 
-        Me.focusControl.AsignarModoEdicion(TipoModoMto.SoloLectura, True)
+        Me.focusControl.AsignarModoEdicion(TipoModoMto.Seleccion, True)
 
         Me.ArticleGrid.AsignarFiltroSelectorColor("Color_Fondo", 0)
 

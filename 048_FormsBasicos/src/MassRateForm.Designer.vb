@@ -761,7 +761,7 @@ Partial Class MassRateForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.X
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(292, 13)
         Me.ExitButton.Name = "btn_salir"
@@ -779,7 +779,7 @@ Partial Class MassRateForm
         Me.RefreshButton.ConHover = True
         Me.RefreshButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.RefreshButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RefreshButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Update
+        Me.RefreshButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.RefreshButton.Image = Nothing
         Me.RefreshButton.Location = New System.Drawing.Point(100, 13)
         Me.RefreshButton.Name = "btn_actualizar"
@@ -788,7 +788,7 @@ Partial Class MassRateForm
         Me.RefreshButton.TabIndex = 26
         Me.RefreshButton.Text = "ACTUALIZAR"
         Me.RefreshButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RefreshButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Actualizar
+        Me.RefreshButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '
@@ -797,7 +797,7 @@ Partial Class MassRateForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Info
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(3, 13)
         Me.HelpButton.Name = "btn_ayuda"
@@ -815,7 +815,7 @@ Partial Class MassRateForm
         Me.KeyboardButton.ConHover = True
         Me.KeyboardButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.KeyboardButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Update
+        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.KeyboardButton.Image = Nothing
         Me.KeyboardButton.Location = New System.Drawing.Point(196, 13)
         Me.KeyboardButton.Name = "btn_Teclado"
@@ -824,7 +824,7 @@ Partial Class MassRateForm
         Me.KeyboardButton.TabIndex = 118
         Me.KeyboardButton.Text = "Teclado"
         Me.KeyboardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Actualizar
+        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'MassRateForm
         '

@@ -354,12 +354,12 @@ Partial Class MaxiPantallaEditorForm
         Me.PreviewKey.ColorIntFinal = System.Drawing.Color.FromArgb(CType(CType(124, Byte), Integer), CType(CType(124, Byte), Integer), CType(CType(124, Byte), Integer))
         Me.PreviewKey.ColorIntInicial = System.Drawing.Color.FromArgb(CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer), CType(CType(235, Byte), Integer))
         Me.PreviewKey.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
-        Me.PreviewKey.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Degradado
+        Me.PreviewKey.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.PreviewKey.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!)
         Me.PreviewKey.FontAlt = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PreviewKey.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
-        Me.PreviewKey.Funcion = CapaUtil.ModTiposTpv.FuncionesTpv.Ninguna
-        Me.PreviewKey.FuncionAlt = CapaUtil.ModTiposTpv.FuncionesTpv.Ninguna
+        Me.PreviewKey.Funcion = CapaUtil.ModTiposTpv.FuncionesTpv.Vacia
+        Me.PreviewKey.FuncionAlt = CapaUtil.ModTiposTpv.FuncionesTpv.Vacia
         Me.PreviewKey.FuncionEspecial = CapaUtil.ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.PreviewKey.Location = New System.Drawing.Point(42, 26)
         Me.PreviewKey.Name = "ZLaTecla1"
@@ -547,7 +547,7 @@ Partial Class MaxiPantallaEditorForm
         Me.InsertPlusContainer.TamanyoBordePLUs = 1
         Me.InsertPlusContainer.Text = "ZContenedorPLUs2"
         Me.InsertPlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
-        Me.InsertPlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguna
+        Me.InsertPlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'DepartmentsPlusContainer
         '
@@ -577,7 +577,7 @@ Partial Class MaxiPantallaEditorForm
         Me.DepartmentsPlusContainer.TamanyoBordePLUs = 1
         Me.DepartmentsPlusContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentsPlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
-        Me.DepartmentsPlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguna
+        Me.DepartmentsPlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'HeaderBindingSource
         '
@@ -618,7 +618,7 @@ Partial Class MaxiPantallaEditorForm
         Me.MaxiPantallaEditionContainer.TamanyoBordePLUs = 1
         Me.MaxiPantallaEditionContainer.Text = "ZContenedorPLUs1"
         Me.MaxiPantallaEditionContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
-        Me.MaxiPantallaEditionContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguna
+        Me.MaxiPantallaEditionContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'MainTabControl
         '
@@ -702,7 +702,7 @@ Partial Class MaxiPantallaEditorForm
         Me.ReorderSourceContainer.TamanyoBordePLUs = 1
         Me.ReorderSourceContainer.Text = "ZContenedorPLUs1"
         Me.ReorderSourceContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
-        Me.ReorderSourceContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguna
+        Me.ReorderSourceContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ReorderPanel
         '
@@ -758,7 +758,7 @@ Partial Class MaxiPantallaEditorForm
         Me.ReorderTargetContainer.TamanyoBordePLUs = 1
         Me.ReorderTargetContainer.Text = "ZContenedorPLUs1"
         Me.ReorderTargetContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
-        Me.ReorderTargetContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguna
+        Me.ReorderTargetContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'SelectColumnButton
         '
@@ -809,7 +809,7 @@ Partial Class MaxiPantallaEditorForm
         Me.OptionsToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyToolButton, Me.SearchPlusToolButton, Me.SearchGeneralToolButton})
         Me.OptionsToolStrip.Location = New System.Drawing.Point(0, 725)
         Me.OptionsToolStrip.Name = "ToolStripOpciones"
-        Me.OptionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Estandar
+        Me.OptionsToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.OptionsToolStrip.Size = New System.Drawing.Size(999, 25)
         Me.OptionsToolStrip.TabIndex = 106
         Me.OptionsToolStrip.Text = "ToolStrip1"

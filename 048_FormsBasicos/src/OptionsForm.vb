@@ -17,7 +17,7 @@ Partial Public Class OptionsForm
         ' the row's Descripcion column. For example, entering a terminal code in a row fills that
         ' row's Descripcion with the terminal's description. Its only use is the Terminal column
         ' further down.
-        Dim cRes As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.RBusquedaTabla)
+        Dim cRes As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         ' Shows a search button in the Terminal cell.
         cRes.ColumnaBotonBusqueda = True
         cRes.SQL_Tabla = "Terminales"
@@ -190,20 +190,20 @@ Partial Public Class OptionsForm
         Foco.Add(Me.CodigoEmpleado_Timenet)
         ' The daily and agreed hour fields are the only single controls given an explicit
         ' RNumerico type. The rest use Add's default.
-        Foco.Add(Me.Horas_LunesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.Horas_MartesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.Horas_MiercolesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.Horas_JuevesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.Horas_ViernesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.Horas_SabadoCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.Horas_DomingoCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.HorasPactadas_LuneasCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.HorasPactadas_MartesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.HorasPactadas_MiercolesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.HorasPactadas_JuevesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.HorasPactadas_ViernesCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.HorasPactadas_SabadoCP, CapaUtil.zModTipos.TipoRes.RNumerico)
-        Foco.Add(Me.HorasPactadas_DomingoCP, CapaUtil.zModTipos.TipoRes.RNumerico)
+        Foco.Add(Me.Horas_LunesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.Horas_MartesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.Horas_MiercolesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.Horas_JuevesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.Horas_ViernesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.Horas_SabadoCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.Horas_DomingoCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.HorasPactadas_LuneasCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.HorasPactadas_MartesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.HorasPactadas_MiercolesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.HorasPactadas_JuevesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.HorasPactadas_ViernesCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.HorasPactadas_SabadoCP, CapaUtil.zModTipos.TipoRes.Numerico9)
+        Foco.Add(Me.HorasPactadas_DomingoCP, CapaUtil.zModTipos.TipoRes.Numerico9)
 
         Foco.Add(Me.ClosingOptionCheck)
 
@@ -211,15 +211,15 @@ Partial Public Class OptionsForm
         Foco.Add(Me.Acceso_Informes)
         ' AddGridR takes column keys of DataGrid's band 0 as strings. A renamed grid column has to
         ' be renamed here too.
-        Foco.AddGrid(Me.DataGrid, CapaUtil.zModTipos.TipoRes.RGrid)
-        Foco.AddGridR(Me.DataGrid, "Camarero", CapaUtil.zModTipos.TipoRes.RTabla)
-        Foco.AddGridR(Me.DataGrid, "Linea", CapaUtil.zModTipos.TipoRes.RTabla)
+        Foco.AddGrid(Me.DataGrid, CapaUtil.zModTipos.TipoRes.GridEditable)
+        Foco.AddGridR(Me.DataGrid, "Camarero", CapaUtil.zModTipos.TipoRes.Ninguna)
+        Foco.AddGridR(Me.DataGrid, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna)
         ' The Terminal column gets a grid lookup driven by cRes, so its configuration must be
         ' complete before this call.
-        Foco.AddGridR(Me.DataGrid, "Terminal", CapaUtil.zModTipos.TipoRes.RBusquedaGrid, , cRes)
+        Foco.AddGridR(Me.DataGrid, "Terminal", CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda, , cRes)
         ' Descripcion stays registered as short text even though the Terminal lookup writes into
         ' it.
-        Foco.AddGridR(Me.DataGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.RTextoCorto)
+        Foco.AddGridR(Me.DataGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.Ninguna)
 
         Foco.Add(Me.PerfilInformes, , 0)
 

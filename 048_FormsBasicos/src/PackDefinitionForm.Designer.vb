@@ -524,7 +524,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus19.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus19.ConHover = True
         Me.ButtonNoFocus19.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus19.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus19.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus19.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus19.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonNoFocus19.Image = Nothing
@@ -535,7 +535,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus19.TabIndex = 417
         Me.ButtonNoFocus19.Text = "x"
         Me.ButtonNoFocus19.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus19.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ButtonNoFocus19.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonNoFocus1
         '
@@ -543,9 +543,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus1.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus1.ConHover = True
         Me.ButtonNoFocus1.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus1.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus1.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus1.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaUp2
+        Me.ButtonNoFocus1.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ButtonNoFocus1.Image = Nothing
         Me.ButtonNoFocus1.Location = New System.Drawing.Point(794, 60)
         Me.ButtonNoFocus1.Name = "cmdLineaArriba1"
@@ -562,9 +562,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus2.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus2.ConHover = True
         Me.ButtonNoFocus2.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus2.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus2.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus2.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDown2
+        Me.ButtonNoFocus2.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ButtonNoFocus2.Image = Nothing
         Me.ButtonNoFocus2.Location = New System.Drawing.Point(794, 177)
         Me.ButtonNoFocus2.Name = "cmdLineaAbajo1"
@@ -581,7 +581,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus3.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus3.ConHover = True
         Me.ButtonNoFocus3.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus3.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus3.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus3.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.ButtonNoFocus3.Image = Nothing
@@ -592,7 +592,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus3.TabIndex = 413
         Me.ButtonNoFocus3.Text = Nothing
         Me.ButtonNoFocus3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar
+        Me.ButtonNoFocus3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'cmdLineaSuperior1
         '
@@ -600,9 +600,9 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior1.BackColor = System.Drawing.Color.Transparent
         Me.cmdLineaSuperior1.ConHover = True
         Me.cmdLineaSuperior1.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.cmdLineaSuperior1.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.cmdLineaSuperior1.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.cmdLineaSuperior1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdLineaSuperior1.Icono = CapaRecursos.BotonNaranja.IconoBoton.AñadirBB
+        Me.cmdLineaSuperior1.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.cmdLineaSuperior1.Image = Nothing
         Me.cmdLineaSuperior1.Location = New System.Drawing.Point(794, 14)
         Me.cmdLineaSuperior1.Name = "cmdLineaSuperior1"
@@ -611,7 +611,7 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior1.TabIndex = 412
         Me.cmdLineaSuperior1.Text = Nothing
         Me.cmdLineaSuperior1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdLineaSuperior1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir
+        Me.cmdLineaSuperior1.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Grid1
         '
@@ -750,7 +750,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus20.ConHover = True
         Me.ButtonNoFocus20.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonNoFocus20.Enabled = False
-        Me.ButtonNoFocus20.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus20.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus20.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus20.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonNoFocus20.Image = Nothing
@@ -761,7 +761,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus20.TabIndex = 421
         Me.ButtonNoFocus20.Text = "x"
         Me.ButtonNoFocus20.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus20.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ButtonNoFocus20.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonNoFocus4
         '
@@ -770,9 +770,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus4.ConHover = True
         Me.ButtonNoFocus4.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonNoFocus4.Enabled = False
-        Me.ButtonNoFocus4.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus4.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus4.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaUp2
+        Me.ButtonNoFocus4.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ButtonNoFocus4.Image = Nothing
         Me.ButtonNoFocus4.Location = New System.Drawing.Point(794, 60)
         Me.ButtonNoFocus4.Name = "cmdLineaArriba2"
@@ -790,9 +790,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus5.ConHover = True
         Me.ButtonNoFocus5.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonNoFocus5.Enabled = False
-        Me.ButtonNoFocus5.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus5.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus5.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDown2
+        Me.ButtonNoFocus5.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ButtonNoFocus5.Image = Nothing
         Me.ButtonNoFocus5.Location = New System.Drawing.Point(794, 177)
         Me.ButtonNoFocus5.Name = "cmdLineaAbajo2"
@@ -810,7 +810,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus6.ConHover = True
         Me.ButtonNoFocus6.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ButtonNoFocus6.Enabled = False
-        Me.ButtonNoFocus6.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus6.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus6.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus6.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.ButtonNoFocus6.Image = Nothing
@@ -821,7 +821,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus6.TabIndex = 417
         Me.ButtonNoFocus6.Text = Nothing
         Me.ButtonNoFocus6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus6.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar
+        Me.ButtonNoFocus6.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'cmdLineaSuperior2
         '
@@ -830,9 +830,9 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior2.ConHover = True
         Me.cmdLineaSuperior2.DialogResult = System.Windows.Forms.DialogResult.None
         Me.cmdLineaSuperior2.Enabled = False
-        Me.cmdLineaSuperior2.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.cmdLineaSuperior2.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.cmdLineaSuperior2.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdLineaSuperior2.Icono = CapaRecursos.BotonNaranja.IconoBoton.AñadirBB
+        Me.cmdLineaSuperior2.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.cmdLineaSuperior2.Image = Nothing
         Me.cmdLineaSuperior2.Location = New System.Drawing.Point(794, 14)
         Me.cmdLineaSuperior2.Name = "cmdLineaSuperior2"
@@ -841,7 +841,7 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior2.TabIndex = 416
         Me.cmdLineaSuperior2.Text = Nothing
         Me.cmdLineaSuperior2.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdLineaSuperior2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir
+        Me.cmdLineaSuperior2.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Grid2
         '
@@ -974,7 +974,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus21.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus21.ConHover = True
         Me.ButtonNoFocus21.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus21.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus21.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus21.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus21.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonNoFocus21.Image = Nothing
@@ -985,7 +985,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus21.TabIndex = 423
         Me.ButtonNoFocus21.Text = "x"
         Me.ButtonNoFocus21.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus21.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ButtonNoFocus21.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonNoFocus7
         '
@@ -993,9 +993,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus7.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus7.ConHover = True
         Me.ButtonNoFocus7.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus7.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus7.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus7.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus7.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaUp2
+        Me.ButtonNoFocus7.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ButtonNoFocus7.Image = Nothing
         Me.ButtonNoFocus7.Location = New System.Drawing.Point(794, 60)
         Me.ButtonNoFocus7.Name = "cmdLineaArriba3"
@@ -1012,9 +1012,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus8.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus8.ConHover = True
         Me.ButtonNoFocus8.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus8.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus8.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus8.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus8.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDown2
+        Me.ButtonNoFocus8.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ButtonNoFocus8.Image = Nothing
         Me.ButtonNoFocus8.Location = New System.Drawing.Point(794, 177)
         Me.ButtonNoFocus8.Name = "cmdLineaAbajo3"
@@ -1031,7 +1031,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus9.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus9.ConHover = True
         Me.ButtonNoFocus9.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus9.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus9.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus9.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus9.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.ButtonNoFocus9.Image = Nothing
@@ -1042,7 +1042,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus9.TabIndex = 419
         Me.ButtonNoFocus9.Text = Nothing
         Me.ButtonNoFocus9.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus9.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar
+        Me.ButtonNoFocus9.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'cmdLineaSuperior3
         '
@@ -1050,9 +1050,9 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior3.BackColor = System.Drawing.Color.Transparent
         Me.cmdLineaSuperior3.ConHover = True
         Me.cmdLineaSuperior3.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.cmdLineaSuperior3.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.cmdLineaSuperior3.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.cmdLineaSuperior3.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdLineaSuperior3.Icono = CapaRecursos.BotonNaranja.IconoBoton.AñadirBB
+        Me.cmdLineaSuperior3.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.cmdLineaSuperior3.Image = Nothing
         Me.cmdLineaSuperior3.Location = New System.Drawing.Point(794, 14)
         Me.cmdLineaSuperior3.Name = "cmdLineaSuperior3"
@@ -1061,7 +1061,7 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior3.TabIndex = 418
         Me.cmdLineaSuperior3.Text = Nothing
         Me.cmdLineaSuperior3.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdLineaSuperior3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir
+        Me.cmdLineaSuperior3.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Grid3
         '
@@ -1194,7 +1194,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus22.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus22.ConHover = True
         Me.ButtonNoFocus22.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus22.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus22.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus22.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus22.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonNoFocus22.Image = Nothing
@@ -1205,7 +1205,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus22.TabIndex = 426
         Me.ButtonNoFocus22.Text = "x"
         Me.ButtonNoFocus22.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus22.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ButtonNoFocus22.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonNoFocus10
         '
@@ -1213,9 +1213,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus10.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus10.ConHover = True
         Me.ButtonNoFocus10.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus10.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus10.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus10.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus10.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaUp2
+        Me.ButtonNoFocus10.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ButtonNoFocus10.Image = Nothing
         Me.ButtonNoFocus10.Location = New System.Drawing.Point(794, 60)
         Me.ButtonNoFocus10.Name = "cmdLineaArriba4"
@@ -1232,9 +1232,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus11.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus11.ConHover = True
         Me.ButtonNoFocus11.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus11.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus11.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus11.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus11.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDown2
+        Me.ButtonNoFocus11.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ButtonNoFocus11.Image = Nothing
         Me.ButtonNoFocus11.Location = New System.Drawing.Point(794, 177)
         Me.ButtonNoFocus11.Name = "cmdLineaAbajo4"
@@ -1251,7 +1251,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus12.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus12.ConHover = True
         Me.ButtonNoFocus12.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus12.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus12.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus12.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus12.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.ButtonNoFocus12.Image = Nothing
@@ -1262,7 +1262,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus12.TabIndex = 422
         Me.ButtonNoFocus12.Text = Nothing
         Me.ButtonNoFocus12.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus12.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar
+        Me.ButtonNoFocus12.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'cmdLineaSuperior4
         '
@@ -1270,9 +1270,9 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior4.BackColor = System.Drawing.Color.Transparent
         Me.cmdLineaSuperior4.ConHover = True
         Me.cmdLineaSuperior4.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.cmdLineaSuperior4.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.cmdLineaSuperior4.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.cmdLineaSuperior4.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdLineaSuperior4.Icono = CapaRecursos.BotonNaranja.IconoBoton.AñadirBB
+        Me.cmdLineaSuperior4.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.cmdLineaSuperior4.Image = Nothing
         Me.cmdLineaSuperior4.Location = New System.Drawing.Point(794, 14)
         Me.cmdLineaSuperior4.Name = "cmdLineaSuperior4"
@@ -1281,7 +1281,7 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior4.TabIndex = 421
         Me.cmdLineaSuperior4.Text = Nothing
         Me.cmdLineaSuperior4.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdLineaSuperior4.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir
+        Me.cmdLineaSuperior4.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Grid4
         '
@@ -1414,7 +1414,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus23.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus23.ConHover = True
         Me.ButtonNoFocus23.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus23.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus23.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus23.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus23.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonNoFocus23.Image = Nothing
@@ -1425,7 +1425,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus23.TabIndex = 429
         Me.ButtonNoFocus23.Text = "x"
         Me.ButtonNoFocus23.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus23.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ButtonNoFocus23.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonNoFocus13
         '
@@ -1433,9 +1433,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus13.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus13.ConHover = True
         Me.ButtonNoFocus13.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus13.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus13.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus13.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus13.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaUp2
+        Me.ButtonNoFocus13.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ButtonNoFocus13.Image = Nothing
         Me.ButtonNoFocus13.Location = New System.Drawing.Point(794, 60)
         Me.ButtonNoFocus13.Name = "cmdLineaArriba5"
@@ -1452,9 +1452,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus14.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus14.ConHover = True
         Me.ButtonNoFocus14.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus14.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus14.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus14.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus14.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDown2
+        Me.ButtonNoFocus14.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ButtonNoFocus14.Image = Nothing
         Me.ButtonNoFocus14.Location = New System.Drawing.Point(794, 177)
         Me.ButtonNoFocus14.Name = "cmdLineaAbajo5"
@@ -1471,7 +1471,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus15.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus15.ConHover = True
         Me.ButtonNoFocus15.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus15.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus15.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus15.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus15.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.ButtonNoFocus15.Image = Nothing
@@ -1482,7 +1482,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus15.TabIndex = 425
         Me.ButtonNoFocus15.Text = Nothing
         Me.ButtonNoFocus15.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus15.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar
+        Me.ButtonNoFocus15.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'cmdLineaSuperior5
         '
@@ -1490,9 +1490,9 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior5.BackColor = System.Drawing.Color.Transparent
         Me.cmdLineaSuperior5.ConHover = True
         Me.cmdLineaSuperior5.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.cmdLineaSuperior5.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.cmdLineaSuperior5.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.cmdLineaSuperior5.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdLineaSuperior5.Icono = CapaRecursos.BotonNaranja.IconoBoton.AñadirBB
+        Me.cmdLineaSuperior5.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.cmdLineaSuperior5.Image = Nothing
         Me.cmdLineaSuperior5.Location = New System.Drawing.Point(794, 14)
         Me.cmdLineaSuperior5.Name = "cmdLineaSuperior5"
@@ -1501,7 +1501,7 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior5.TabIndex = 424
         Me.cmdLineaSuperior5.Text = Nothing
         Me.cmdLineaSuperior5.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdLineaSuperior5.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir
+        Me.cmdLineaSuperior5.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Grid5
         '
@@ -1634,7 +1634,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus24.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus24.ConHover = True
         Me.ButtonNoFocus24.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus24.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus24.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus24.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus24.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ButtonNoFocus24.Image = Nothing
@@ -1645,7 +1645,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus24.TabIndex = 432
         Me.ButtonNoFocus24.Text = "x"
         Me.ButtonNoFocus24.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus24.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.ButtonNoFocus24.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ButtonNoFocus16
         '
@@ -1653,9 +1653,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus16.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus16.ConHover = True
         Me.ButtonNoFocus16.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus16.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus16.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus16.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus16.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaUp2
+        Me.ButtonNoFocus16.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.ButtonNoFocus16.Image = Nothing
         Me.ButtonNoFocus16.Location = New System.Drawing.Point(794, 60)
         Me.ButtonNoFocus16.Name = "cmdLineaArriba6"
@@ -1672,9 +1672,9 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus17.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus17.ConHover = True
         Me.ButtonNoFocus17.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus17.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus17.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus17.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ButtonNoFocus17.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDown2
+        Me.ButtonNoFocus17.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.ButtonNoFocus17.Image = Nothing
         Me.ButtonNoFocus17.Location = New System.Drawing.Point(794, 177)
         Me.ButtonNoFocus17.Name = "cmdLineaAbajo6"
@@ -1691,7 +1691,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus18.BackColor = System.Drawing.Color.Transparent
         Me.ButtonNoFocus18.ConHover = True
         Me.ButtonNoFocus18.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ButtonNoFocus18.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.ButtonNoFocus18.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.ButtonNoFocus18.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ButtonNoFocus18.Icono = CapaRecursos.BotonNaranja.IconoBoton.Insertar
         Me.ButtonNoFocus18.Image = Nothing
@@ -1702,7 +1702,7 @@ Partial Public Class PackDefinitionForm
         Me.ButtonNoFocus18.TabIndex = 428
         Me.ButtonNoFocus18.Text = Nothing
         Me.ButtonNoFocus18.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ButtonNoFocus18.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Insertar
+        Me.ButtonNoFocus18.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'cmdLineaSuperior6
         '
@@ -1710,9 +1710,9 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior6.BackColor = System.Drawing.Color.Transparent
         Me.cmdLineaSuperior6.ConHover = True
         Me.cmdLineaSuperior6.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.cmdLineaSuperior6.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Marshmellow
+        Me.cmdLineaSuperior6.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.cmdLineaSuperior6.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.cmdLineaSuperior6.Icono = CapaRecursos.BotonNaranja.IconoBoton.AñadirBB
+        Me.cmdLineaSuperior6.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.cmdLineaSuperior6.Image = Nothing
         Me.cmdLineaSuperior6.Location = New System.Drawing.Point(794, 14)
         Me.cmdLineaSuperior6.Name = "cmdLineaSuperior6"
@@ -1721,7 +1721,7 @@ Partial Public Class PackDefinitionForm
         Me.cmdLineaSuperior6.TabIndex = 427
         Me.cmdLineaSuperior6.Text = Nothing
         Me.cmdLineaSuperior6.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.cmdLineaSuperior6.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Añadir
+        Me.cmdLineaSuperior6.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'Grid6
         '
@@ -1875,7 +1875,7 @@ Partial Public Class PackDefinitionForm
         Me.PluContainer1.TamanyoBordePLUs = 1
         Me.PluContainer1.Text = "ZContenedorPLUs1"
         Me.PluContainer1.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Defecto
-        Me.PluContainer1.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SimpleSinControl
+        Me.PluContainer1.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'PluContainer2
         '
@@ -1908,7 +1908,7 @@ Partial Public Class PackDefinitionForm
         Me.PluContainer2.TamanyoBordePLUs = 1
         Me.PluContainer2.Text = "ZContenedorPLUs1"
         Me.PluContainer2.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Defecto
-        Me.PluContainer2.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SimpleSinControl
+        Me.PluContainer2.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'Panel1
         '

@@ -71,7 +71,7 @@ Partial Class PaymentGatewayKeyForm
         Me.TestConnectionButton.BackColor = System.Drawing.Color.Transparent
         Me.TestConnectionButton.ConHover = True
         Me.TestConnectionButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.TestConnectionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Oscuro
+        Me.TestConnectionButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.TestConnectionButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.TestConnectionButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.TestConnectionButton.Image = Nothing
@@ -87,7 +87,7 @@ Partial Class PaymentGatewayKeyForm
         Me.VerContraseñaBotonNaranja.BackColor = System.Drawing.Color.Transparent
         Me.VerContraseñaBotonNaranja.ConHover = True
         Me.VerContraseñaBotonNaranja.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VerContraseñaBotonNaranja.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Oscuro
+        Me.VerContraseñaBotonNaranja.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Gris
         Me.VerContraseñaBotonNaranja.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.VerContraseñaBotonNaranja.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VerContraseñaBotonNaranja.Image = CType(resources.GetObject("VerContraseñaBotonNaranja.Image"), System.Drawing.Image)

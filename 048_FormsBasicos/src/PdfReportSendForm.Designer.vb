@@ -107,7 +107,7 @@ Partial Class PdfReportSendForm
         Me.ExitButton.TabIndex = 7
         Me.ExitButton.Text = "SALIR"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.botonSalir
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'HelpButton
         '
@@ -125,7 +125,7 @@ Partial Class PdfReportSendForm
         Me.HelpButton.TabIndex = 4
         Me.HelpButton.Text = "AYUDA"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAyuda
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'SendMailButton
         '
@@ -134,7 +134,7 @@ Partial Class PdfReportSendForm
         Me.SendMailButton.ConHover = True
         Me.SendMailButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SendMailButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SendMailButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Enviar
+        Me.SendMailButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SendMailButton.Image = Nothing
         Me.SendMailButton.Location = New System.Drawing.Point(549, 44)
         Me.SendMailButton.Name = "btn_enviar"
@@ -143,7 +143,7 @@ Partial Class PdfReportSendForm
         Me.SendMailButton.TabIndex = 6
         Me.SendMailButton.Text = "ENVIAR MAIL"
         Me.SendMailButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SendMailButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonAceptar
+        Me.SendMailButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ManagementList
         '
@@ -174,7 +174,7 @@ Partial Class PdfReportSendForm
         Me.SelectAllManagementButton.Tag = "2"
         Me.SelectAllManagementButton.Text = Nothing
         Me.SelectAllManagementButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectAllManagementButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNada
+        Me.SelectAllManagementButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'ClearManagementButton
         '
@@ -193,7 +193,7 @@ Partial Class PdfReportSendForm
         Me.ClearManagementButton.Tag = "2"
         Me.ClearManagementButton.Text = Nothing
         Me.ClearManagementButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearManagementButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNada
+        Me.ClearManagementButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'SelectAllDismGestButton
         '
@@ -212,7 +212,7 @@ Partial Class PdfReportSendForm
         Me.SelectAllDismGestButton.Tag = "2"
         Me.SelectAllDismGestButton.Text = Nothing
         Me.SelectAllDismGestButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectAllDismGestButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNada
+        Me.SelectAllDismGestButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'ClearDismGestButton
         '
@@ -231,7 +231,7 @@ Partial Class PdfReportSendForm
         Me.ClearDismGestButton.Tag = "2"
         Me.ClearDismGestButton.Text = Nothing
         Me.ClearDismGestButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearDismGestButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNada
+        Me.ClearDismGestButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'DispatchList
         '
@@ -262,7 +262,7 @@ Partial Class PdfReportSendForm
         Me.SelectAllDisDrvButton.Tag = "2"
         Me.SelectAllDisDrvButton.Text = Nothing
         Me.SelectAllDisDrvButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectAllDisDrvButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNada
+        Me.SelectAllDisDrvButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'ClearDisDrvButton
         '
@@ -281,7 +281,7 @@ Partial Class PdfReportSendForm
         Me.ClearDisDrvButton.Tag = "2"
         Me.ClearDisDrvButton.Text = Nothing
         Me.ClearDisDrvButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearDisDrvButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNada
+        Me.ClearDisDrvButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'DriverDispatchList
         '
@@ -341,7 +341,7 @@ Partial Class PdfReportSendForm
         Me.RemoveAttachmentButton.BackColor = System.Drawing.Color.Transparent
         Me.RemoveAttachmentButton.ConHover = True
         Me.RemoveAttachmentButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RemoveAttachmentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.SoloIcono
+        Me.RemoveAttachmentButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.RemoveAttachmentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.RemoveAttachmentButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.RemoveAttachmentButton.Image = Nothing
@@ -636,7 +636,7 @@ Partial Class PdfReportSendForm
         Me.KeyboardButton.TabIndex = 68
         Me.KeyboardButton.Text = "TECLADO"
         Me.KeyboardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNada
+        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'PdfReportSendForm
         '

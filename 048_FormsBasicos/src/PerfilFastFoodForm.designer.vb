@@ -240,9 +240,9 @@ Partial Class PerfilFastFoodForm
         Me.ClearAllButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearAllButton.ConHover = True
         Me.ClearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ClearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NinguServidor
+        Me.ClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ClearAllButton.Image = Nothing
         Me.ClearAllButton.Location = New System.Drawing.Point(867, 206)
         Me.ClearAllButton.Name = "zbtn_borrar_todo"
@@ -251,7 +251,7 @@ Partial Class PerfilFastFoodForm
         Me.ClearAllButton.TabIndex = 77
         Me.ClearAllButton.Text = "Todo"
         Me.ClearAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranjaGrande
+        Me.ClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_borrar_linea
         '
@@ -259,9 +259,9 @@ Partial Class PerfilFastFoodForm
         Me.ClearLineButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearLineButton.ConHover = True
         Me.ClearLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ClearLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NinguServidor
+        Me.ClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ClearLineButton.Image = Nothing
         Me.ClearLineButton.Location = New System.Drawing.Point(867, 166)
         Me.ClearLineButton.Name = "zbtn_borrar_linea"
@@ -270,7 +270,7 @@ Partial Class PerfilFastFoodForm
         Me.ClearLineButton.TabIndex = 76
         Me.ClearLineButton.Text = "Linea"
         Me.ClearLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranjaGrande
+        Me.ClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'zbtn_Inicio
         '
@@ -278,9 +278,9 @@ Partial Class PerfilFastFoodForm
         Me.FirstButton.BackColor = System.Drawing.Color.Transparent
         Me.FirstButton.ConHover = True
         Me.FirstButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.FirstButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.DeRecepcion
+        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.FirstButton.Image = Nothing
         Me.FirstButton.Location = New System.Drawing.Point(867, 83)
         Me.FirstButton.Name = "zbtn_Inicio"
@@ -297,9 +297,9 @@ Partial Class PerfilFastFoodForm
         Me.LastButton.BackColor = System.Drawing.Color.Transparent
         Me.LastButton.ConHover = True
         Me.LastButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.LastButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinComparar
+        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.LastButton.Image = Nothing
         Me.LastButton.Location = New System.Drawing.Point(867, 291)
         Me.LastButton.Name = "zbtn_Ultima"
@@ -316,9 +316,9 @@ Partial Class PerfilFastFoodForm
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SIG
+        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.NextButton.Image = Nothing
         Me.NextButton.Location = New System.Drawing.Point(867, 252)
         Me.NextButton.Name = "zbtn_Siguiente"
@@ -327,7 +327,7 @@ Partial Class PerfilFastFoodForm
         Me.NextButton.TabIndex = 73
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Avanzar
         '
         'zbtn_Anterior
         '
@@ -335,9 +335,9 @@ Partial Class PerfilFastFoodForm
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ANT
+        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.PreviousButton.Image = Nothing
         Me.PreviousButton.Location = New System.Drawing.Point(867, 122)
         Me.PreviousButton.Name = "zbtn_Anterior"
@@ -346,7 +346,7 @@ Partial Class PerfilFastFoodForm
         Me.PreviousButton.TabIndex = 72
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Retroceder
         '
         'DescripcionLabel
         '
@@ -477,7 +477,7 @@ Partial Class PerfilFastFoodForm
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
         Me.PlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Multilinea
-        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguno
+        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'btn_departamentos
         '
@@ -515,9 +515,9 @@ Partial Class PerfilFastFoodForm
         Me.IncludeFamilyButton.BackColor = System.Drawing.Color.Transparent
         Me.IncludeFamilyButton.ConHover = True
         Me.IncludeFamilyButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IncludeFamilyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.IncludeFamilyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.IncludeFamilyButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.IncludeFamilyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.DeRecepcion
+        Me.IncludeFamilyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.IncludeFamilyButton.Image = Nothing
         Me.IncludeFamilyButton.Location = New System.Drawing.Point(280, 7)
         Me.IncludeFamilyButton.Name = "zbtn_if"
@@ -534,9 +534,9 @@ Partial Class PerfilFastFoodForm
         Me.AddFamilyButton.BackColor = System.Drawing.Color.Transparent
         Me.AddFamilyButton.ConHover = True
         Me.AddFamilyButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AddFamilyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.AddFamilyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.AddFamilyButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddFamilyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ANT
+        Me.AddFamilyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.AddFamilyButton.Image = Nothing
         Me.AddFamilyButton.Location = New System.Drawing.Point(280, 48)
         Me.AddFamilyButton.Name = "zbtn_af"
@@ -545,7 +545,7 @@ Partial Class PerfilFastFoodForm
         Me.AddFamilyButton.TabIndex = 80
         Me.AddFamilyButton.Text = Nothing
         Me.AddFamilyButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AddFamilyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.AddFamilyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Retroceder
         '
         'zbtn_sf
         '
@@ -553,9 +553,9 @@ Partial Class PerfilFastFoodForm
         Me.RemoveFamilyButton.BackColor = System.Drawing.Color.Transparent
         Me.RemoveFamilyButton.ConHover = True
         Me.RemoveFamilyButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RemoveFamilyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.RemoveFamilyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.RemoveFamilyButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RemoveFamilyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SIG
+        Me.RemoveFamilyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.RemoveFamilyButton.Image = Nothing
         Me.RemoveFamilyButton.Location = New System.Drawing.Point(280, 167)
         Me.RemoveFamilyButton.Name = "zbtn_sf"
@@ -564,7 +564,7 @@ Partial Class PerfilFastFoodForm
         Me.RemoveFamilyButton.TabIndex = 85
         Me.RemoveFamilyButton.Text = Nothing
         Me.RemoveFamilyButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RemoveFamilyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente
+        Me.RemoveFamilyButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Avanzar
         '
         'zbtn_uf
         '
@@ -572,9 +572,9 @@ Partial Class PerfilFastFoodForm
         Me.ClearFamilyButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearFamilyButton.ConHover = True
         Me.ClearFamilyButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearFamilyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.ClearFamilyButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.ClearFamilyButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ClearFamilyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinComparar
+        Me.ClearFamilyButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ClearFamilyButton.Image = Nothing
         Me.ClearFamilyButton.Location = New System.Drawing.Point(280, 208)
         Me.ClearFamilyButton.Name = "zbtn_uf"
@@ -591,9 +591,9 @@ Partial Class PerfilFastFoodForm
         Me.IncludeArticleButton.BackColor = System.Drawing.Color.Transparent
         Me.IncludeArticleButton.ConHover = True
         Me.IncludeArticleButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.IncludeArticleButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.IncludeArticleButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.IncludeArticleButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.IncludeArticleButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.DeRecepcion
+        Me.IncludeArticleButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.IncludeArticleButton.Image = Nothing
         Me.IncludeArticleButton.Location = New System.Drawing.Point(883, 7)
         Me.IncludeArticleButton.Name = "zbtn_ia"
@@ -610,9 +610,9 @@ Partial Class PerfilFastFoodForm
         Me.AddArticleButton.BackColor = System.Drawing.Color.Transparent
         Me.AddArticleButton.ConHover = True
         Me.AddArticleButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AddArticleButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.AddArticleButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.AddArticleButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddArticleButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ANT
+        Me.AddArticleButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.AddArticleButton.Image = Nothing
         Me.AddArticleButton.Location = New System.Drawing.Point(883, 48)
         Me.AddArticleButton.Name = "zbtn_aa"
@@ -621,7 +621,7 @@ Partial Class PerfilFastFoodForm
         Me.AddArticleButton.TabIndex = 82
         Me.AddArticleButton.Text = Nothing
         Me.AddArticleButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AddArticleButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.AddArticleButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Retroceder
         '
         'zbtn_da
         '
@@ -629,9 +629,9 @@ Partial Class PerfilFastFoodForm
         Me.DeleteArticleButton.BackColor = System.Drawing.Color.Transparent
         Me.DeleteArticleButton.ConHover = True
         Me.DeleteArticleButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeleteArticleButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.DeleteArticleButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.DeleteArticleButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteArticleButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SIG
+        Me.DeleteArticleButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.DeleteArticleButton.Image = Nothing
         Me.DeleteArticleButton.Location = New System.Drawing.Point(883, 167)
         Me.DeleteArticleButton.Name = "zbtn_da"
@@ -640,7 +640,7 @@ Partial Class PerfilFastFoodForm
         Me.DeleteArticleButton.TabIndex = 83
         Me.DeleteArticleButton.Text = Nothing
         Me.DeleteArticleButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteArticleButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente
+        Me.DeleteArticleButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Avanzar
         '
         'zbtn_ua
         '
@@ -648,9 +648,9 @@ Partial Class PerfilFastFoodForm
         Me.RemoveArticleButton.BackColor = System.Drawing.Color.Transparent
         Me.RemoveArticleButton.ConHover = True
         Me.RemoveArticleButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.RemoveArticleButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Filled
+        Me.RemoveArticleButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Solido
         Me.RemoveArticleButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RemoveArticleButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinComparar
+        Me.RemoveArticleButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.RemoveArticleButton.Image = Nothing
         Me.RemoveArticleButton.Location = New System.Drawing.Point(883, 208)
         Me.RemoveArticleButton.Name = "zbtn_ua"
@@ -743,7 +743,7 @@ Partial Class PerfilFastFoodForm
         Me.DepartmentContainer.TamanyoBordePLUs = 1
         Me.DepartmentContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Multilinea
-        Me.DepartmentContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguno
+        Me.DepartmentContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ug_familias
         '

@@ -8,7 +8,7 @@ Partial Class PosSettingsForm2
         If GridPrincipal.DisplayLayout.Bands(0).Columns.Exists("Descripcion") = False Then GridPrincipal.DisplayLayout.Bands(0).Columns.Add("Descripcion")
         ' This lookup is used only by the Turno grid column. It searches Turnos by Codigo and
         ' writes the matching Descripcion into the grid's Descripcion column.
-        Dim restriccionTurno As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.SRC_Local)
+        Dim restriccionTurno As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Ninguna)
         restriccionTurno.ColumnaBotonBusqueda = True
         restriccionTurno.SQL_Tabla = "Turnos"
         restriccionTurno.SQL_Columnas = "Codigo,Descripcion"
@@ -19,7 +19,7 @@ Partial Class PosSettingsForm2
 
         ' One restriction object is shared by every numeric editor that receives it, so changing
         ' MostrarMoneda here changes all of them at once.
-        Dim restriccionAlfa As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.SRC_Alfabetico)
+        Dim restriccionAlfa As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Ninguna)
         restriccionAlfa.MostrarMoneda = False
 
         foco.Add(Codigo)
@@ -31,10 +31,10 @@ Partial Class PosSettingsForm2
 
         ' These codes are numeric but are registered with no default, unlike the printer fields
         ' further down, which default to 0.
-        foco.Add(Codigo_Local, CapaUtil.zModTipos.TipoRes.SRC_Numerico)
-        foco.Add(Almacen_Salida, CapaUtil.zModTipos.TipoRes.SRC_Numerico)
-        foco.Add(Almacen_Salida_Comandas_Externas, CapaUtil.zModTipos.TipoRes.SRC_Numerico)
-        foco.Add(Motivo_Regularizacion, CapaUtil.zModTipos.TipoRes.SRC_Numerico)
+        foco.Add(Codigo_Local, CapaUtil.zModTipos.TipoRes.Numerico9)
+        foco.Add(Almacen_Salida, CapaUtil.zModTipos.TipoRes.Numerico9)
+        foco.Add(Almacen_Salida_Comandas_Externas, CapaUtil.zModTipos.TipoRes.Numerico9)
+        foco.Add(Motivo_Regularizacion, CapaUtil.zModTipos.TipoRes.Numerico9)
 
         foco.Add(Impresora_Cajon, , 0)
         foco.Add(Impresora_Informes, , 0)
@@ -51,39 +51,39 @@ Partial Class PosSettingsForm2
 
         ' This printer is typed as numeric and defaults to 0, while the printer fields above pass
         ' only a default.
-        foco.Add(Impresora_DocumentosGestion, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0)
+        foco.Add(Impresora_DocumentosGestion, CapaUtil.zModTipos.TipoRes.Numerico9, 0)
 
         foco.Add(AlmacenTextEditor)
-        foco.Add(NumericEditor2, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0, restriccionAlfa)
-        foco.Add(NumericEditor3, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0, restriccionAlfa)
-        foco.Add(NumericEditor, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0, restriccionAlfa)
+        foco.Add(NumericEditor2, CapaUtil.zModTipos.TipoRes.Numerico9, 0, restriccionAlfa)
+        foco.Add(NumericEditor3, CapaUtil.zModTipos.TipoRes.Numerico9, 0, restriccionAlfa)
+        foco.Add(NumericEditor, CapaUtil.zModTipos.TipoRes.Numerico9, 0, restriccionAlfa)
         foco.Add(CustomerNameEditor)
-        foco.Add(SeriesCounterEditor, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0, restriccionAlfa)
-        foco.Add(CustomerNumberEditor, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0, restriccionAlfa)
-        foco.Add(SeriesNumberEditor, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0, restriccionAlfa)
+        foco.Add(SeriesCounterEditor, CapaUtil.zModTipos.TipoRes.Numerico9, 0, restriccionAlfa)
+        foco.Add(CustomerNumberEditor, CapaUtil.zModTipos.TipoRes.Numerico9, 0, restriccionAlfa)
+        foco.Add(SeriesNumberEditor, CapaUtil.zModTipos.TipoRes.Numerico9, 0, restriccionAlfa)
         foco.Add(PrinterNameEditor)
-        foco.Add(RectifyNumberEditor, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0, restriccionAlfa)
+        foco.Add(RectifyNumberEditor, CapaUtil.zModTipos.TipoRes.Numerico9, 0, restriccionAlfa)
 
         foco.Add(OpcionParaCerrarAlCobrar, , 0)
         foco.Add(AbrirCajonDespuesDeCerrar)
 
         ' The grid is registered before its columns.
-        foco.AddGrid(GridPrincipal, CapaUtil.zModTipos.TipoRes.SRC_Grid)
+        foco.AddGrid(GridPrincipal, CapaUtil.zModTipos.TipoRes.GridEditable)
 
         ' Codigo and Linea are both key columns, so a grid row is identified by the pair rather
         ' than by either value alone.
-        foco.AddGridR(GridPrincipal, "Codigo", CapaUtil.zModTipos.TipoRes.SRC_Clave)
-        foco.AddGridR(GridPrincipal, "Linea", CapaUtil.zModTipos.TipoRes.SRC_Clave)
+        foco.AddGridR(GridPrincipal, "Codigo", CapaUtil.zModTipos.TipoRes.Ninguna)
+        foco.AddGridR(GridPrincipal, "Linea", CapaUtil.zModTipos.TipoRes.Ninguna)
 
         ' The Turno column gets its lookup rule through the restriction argument rather than
         ' through a type.
         foco.AddGridR(GridPrincipal, "Turno", , , restriccionTurno)
-        foco.AddGridR(GridPrincipal, "Descripcion", CapaUtil.zModTipos.TipoRes.SRC_Descripcion)
+        foco.AddGridR(GridPrincipal, "Descripcion", CapaUtil.zModTipos.TipoRes.Ninguna)
         foco.AddGridR(GridPrincipal, "Tipo_Precio", , 1)
 
         foco.Add(Enviar_Recaudacion_Cierre_Dia)
         foco.Add(Enviar_Recaudacion_PorEmail_AlCierre)
-        foco.Add(Codigo_Config_Email, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0)
+        foco.Add(Codigo_Config_Email, CapaUtil.zModTipos.TipoRes.Numerico9, 0)
         foco.Add(Exportar_Datos_Cierre_Dia)
         foco.Add(Codigo_Plantilla_Export_Datos)
         foco.Add(Actualizar_Almacen_En_Cierre)
@@ -97,7 +97,7 @@ Partial Class PosSettingsForm2
         foco.Add(Aparca_Tic_Empleado)
         foco.Add(Coment_Tic_Aparcados)
         foco.Add(Imprimir_Comprobante_Aparcar)
-        foco.Add(Impresora_Comprobante_Tic_Aparc, CapaUtil.zModTipos.TipoRes.SRC_Numerico)
+        foco.Add(Impresora_Comprobante_Tic_Aparc, CapaUtil.zModTipos.TipoRes.Numerico9)
         foco.Add(Activar_Diseno_Barra)
         foco.Add(Referencia_TicAparcado)
 
@@ -138,7 +138,7 @@ Partial Class PosSettingsForm2
         foco.Add(VisualizarEtiquetaComprobanteEnTpv)
 
         foco.Add(Perfil_Plus, , 0)
-        foco.Add(Descuento, CapaUtil.zModTipos.TipoRes.SRC_Codigo)
+        foco.Add(Descuento, CapaUtil.zModTipos.TipoRes.Ninguna)
         foco.Add(Camarero_Defecto)
 
         foco.Add(MaxiPantalla_Defecto, , 0)
@@ -190,7 +190,7 @@ Partial Class PosSettingsForm2
 
         ' The display courtesy time, the wait screen activation and the automatic lock each use
         ' the time input type.
-        foco.Add(Tiempo_Display_Mensaje_Cortesia, CapaUtil.zModTipos.TipoRes.SRC_Tiempo)
+        foco.Add(Tiempo_Display_Mensaje_Cortesia, CapaUtil.zModTipos.TipoRes.HoraMin)
         foco.Add(VisualizacionDisplayPeso)
         foco.Add(BorrarDisplayDespuesDeTicket)
         foco.Add(Cerrar_Sin_Imprimir)
@@ -199,9 +199,9 @@ Partial Class PosSettingsForm2
 
         ' The three cash alert printers use the printer input type rather than a numeric code like
         ' the other printer fields.
-        foco.Add(Imp_Aviso_Caja1, CapaUtil.zModTipos.TipoRes.SRC_Impresora)
-        foco.Add(Imp_Aviso_Caja2, CapaUtil.zModTipos.TipoRes.SRC_Impresora)
-        foco.Add(Imp_Aviso_Caja3, CapaUtil.zModTipos.TipoRes.SRC_Impresora)
+        foco.Add(Imp_Aviso_Caja1, CapaUtil.zModTipos.TipoRes.Ninguna)
+        foco.Add(Imp_Aviso_Caja2, CapaUtil.zModTipos.TipoRes.Ninguna)
+        foco.Add(Imp_Aviso_Caja3, CapaUtil.zModTipos.TipoRes.Ninguna)
 
         foco.Add(Modo_Balanza, , 0)
 
@@ -211,7 +211,7 @@ Partial Class PosSettingsForm2
 
         foco.Add(Activar_Fondo_Espera)
         foco.Add(Fondo_Espera_Salon_Imagen)
-        foco.Add(Fondo_Espera_Tiempo_Activacion, CapaUtil.zModTipos.TipoRes.SRC_Tiempo)
+        foco.Add(Fondo_Espera_Tiempo_Activacion, CapaUtil.zModTipos.TipoRes.HoraMin)
         foco.Add(Fondo_Espera_Ruta_Imagen)
 
         foco.Add(Control_Empleados)
@@ -229,7 +229,7 @@ Partial Class PosSettingsForm2
         ' two are the same.
         foco.Add(Tipo_Agrupacion, Nothing, 1)
 
-        foco.Add(Tiempo_Bloqueo_Automatico, CapaUtil.zModTipos.TipoRes.SRC_Tiempo)
+        foco.Add(Tiempo_Bloqueo_Automatico, CapaUtil.zModTipos.TipoRes.HoraMin)
         ' The default is passed as a string, so the four digits keep their leading zeros. A
         ' numeric 0000 would be just 0.
         foco.Add(Password_Bloqueo, , "0000")
@@ -259,7 +259,7 @@ Partial Class PosSettingsForm2
         foco.Add(Activar_Segunda_Pantalla)
         foco.Add(Codigo_Segunda_Pantalla)
 
-        foco.Add(ImpAux_PresupuestosTpv, CapaUtil.zModTipos.TipoRes.SRC_Numerico, 0, restriccionAlfa)
+        foco.Add(ImpAux_PresupuestosTpv, CapaUtil.zModTipos.TipoRes.Numerico9, 0, restriccionAlfa)
 
         foco.Add(BudgetTextEditor)
 
@@ -267,8 +267,8 @@ Partial Class PosSettingsForm2
         foco.Add(ServidorSQLTAC)
 
         ' Both communication codes are numeric with no default.
-        foco.Add(Codigo_Comunicaciones, CapaUtil.zModTipos.TipoRes.SRC_Numerico)
-        foco.Add(Codigo_TerminalComunicaciones, CapaUtil.zModTipos.TipoRes.SRC_Numerico)
+        foco.Add(Codigo_Comunicaciones, CapaUtil.zModTipos.TipoRes.Numerico9)
+        foco.Add(Codigo_TerminalComunicaciones, CapaUtil.zModTipos.TipoRes.Numerico9)
     End Sub
 
 End Class

@@ -323,7 +323,7 @@ Partial Class PriceChangeForm
         Me.RefreshButton.ConHover = True
         Me.RefreshButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.RefreshButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.RefreshButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Actualizar
+        Me.RefreshButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Refrescar
         Me.RefreshButton.Image = Nothing
         Me.RefreshButton.Location = New System.Drawing.Point(843, 9)
         Me.RefreshButton.Name = "btn_actualizar"
@@ -332,7 +332,7 @@ Partial Class PriceChangeForm
         Me.RefreshButton.TabIndex = 96
         Me.RefreshButton.Text = "Actualizar"
         Me.RefreshButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.RefreshButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Actualizar
+        Me.RefreshButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '

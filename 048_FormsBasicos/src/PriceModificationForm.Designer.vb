@@ -133,7 +133,7 @@ Partial Class PriceModificationForm
         Me.CancelButton.TabIndex = 70
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NoMarcar
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'PriceCheckGroup
         '
@@ -463,7 +463,7 @@ Partial Class PriceModificationForm
         Me.KeyboardButton.TabIndex = 116
         Me.KeyboardButton.Text = "Teclado"
         Me.KeyboardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Teclado
+        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PriceModificationForm
         '

@@ -199,7 +199,7 @@ Partial Class PrintMenuParamsForm
         Me.ExitButton.TabIndex = 99
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancela
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'PrintButton
         '
@@ -217,7 +217,7 @@ Partial Class PrintMenuParamsForm
         Me.PrintButton.TabIndex = 98
         Me.PrintButton.Text = "Imprimir"
         Me.PrintButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imprime
+        Me.PrintButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Imprimir
         '
         'PrintMenuParamsForm
         '

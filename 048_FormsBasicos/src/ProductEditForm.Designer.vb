@@ -2914,7 +2914,7 @@ Partial Class ProductEditForm
         Me.tsInferior.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.tsInferior.Location = New System.Drawing.Point(0, 651)
         Me.tsInferior.Name = "tsInferior"
-        Me.tsInferior.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Normal
+        Me.tsInferior.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.tsInferior.Size = New System.Drawing.Size(977, 23)
         Me.tsInferior.TabIndex = 387
         Me.tsInferior.Text = "ToolStrip1"

@@ -34,7 +34,7 @@ Partial Public Class ProductEditForm
         af.Add(Color_LetraUltraColorPicker)
 
         'Nuevos
-        af.Add(PVP1UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1UltraMaskedEdit, zModTipos.TipoRes.Precio)
         ' PVP2 to PVP5 pass Nothing as the type and share RestriccionPVP, while PVP1 alone gets
         ' ResNum. Changing the rule for one of these levels changes all four unless that level is
         ' given its own restriction.
@@ -72,7 +72,7 @@ Partial Public Class ProductEditForm
         ' description. A new portion needs its own restriction rather than reusing another
         ' portion's, or the two would be bound together.
         af.Add(Descripcion_Proporcion_2UltraTextEditor)
-        af.Add(PVP1_Proporcion_2UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Proporcion_2UltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Proporcion_2UltraMaskedEdit, Nothing, , RestriccionProporcion2)
         af.Add(PVP3_Proporcion_2UltraMaskedEdit, Nothing, , RestriccionProporcion2)
         af.Add(PVP4_Proporcion_2UltraMaskedEdit, Nothing, , RestriccionProporcion2)
@@ -80,7 +80,7 @@ Partial Public Class ProductEditForm
 
         af.Add(Es_Activar_Proporcion_3UltraCheckEditor)
         af.Add(Descripcion_Proporcion_3UltraTextEditor)
-        af.Add(PVP1_Proporcion_3UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Proporcion_3UltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Proporcion_3UltraMaskedEdit, Nothing, , RestriccionProporcion3)
         af.Add(PVP3_Proporcion_3UltraMaskedEdit, Nothing, , RestriccionProporcion3)
         af.Add(PVP4_Proporcion_3UltraMaskedEdit, Nothing, , RestriccionProporcion3)
@@ -88,7 +88,7 @@ Partial Public Class ProductEditForm
 
         af.Add(Es_Activar_Proporcion_4UltraCheckEditor)
         af.Add(Descripcion_Proporcion_4UltraTextEditor)
-        af.Add(PVP1_Proporcion_4UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Proporcion_4UltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Proporcion_4UltraMaskedEdit, Nothing, , RestriccionProporcion4)
         af.Add(PVP3_Proporcion_4UltraMaskedEdit, Nothing, , RestriccionProporcion4)
         af.Add(PVP4_Proporcion_4UltraMaskedEdit, Nothing, , RestriccionProporcion4)
@@ -96,7 +96,7 @@ Partial Public Class ProductEditForm
 
         af.Add(Es_Activar_Proporcion_5UltraCheckEditor)
         af.Add(Descripcion_Proporcion_5UltraTextEditor)
-        af.Add(PVP1_Proporcion_5UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Proporcion_5UltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Proporcion_5UltraMaskedEdit, Nothing, , RestriccionProporcion5)
         af.Add(PVP3_Proporcion_5UltraMaskedEdit, Nothing, , RestriccionProporcion5)
         af.Add(PVP4_Proporcion_5UltraMaskedEdit, Nothing, , RestriccionProporcion5)
@@ -104,7 +104,7 @@ Partial Public Class ProductEditForm
 
         af.Add(Es_Activar_Proporcion_6UltraCheckEditor)
         af.Add(Descripcion_Proporcion_6UltraTextEditor)
-        af.Add(PVP1_Proporcion_6UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Proporcion_6UltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Proporcion_6UltraMaskedEdit, Nothing, , RestriccionProporcion6)
         af.Add(PVP3_Proporcion_6UltraMaskedEdit, Nothing, , RestriccionProporcion6)
         af.Add(PVP4_Proporcion_6UltraMaskedEdit, Nothing, , RestriccionProporcion6)
@@ -112,7 +112,7 @@ Partial Public Class ProductEditForm
 
         af.Add(Es_Activar_Proporcion_7UltraCheckEditor)
         af.Add(Descripcion_Proporcion_7UltraTextEditor)
-        af.Add(PVP1_Proporcion_7UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Proporcion_7UltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Proporcion_7UltraMaskedEdit, Nothing, , RestriccionProporcion7)
         af.Add(PVP3_Proporcion_7UltraMaskedEdit, Nothing, , RestriccionProporcion7)
         af.Add(PVP4_Proporcion_7UltraMaskedEdit, Nothing, , RestriccionProporcion7)
@@ -120,7 +120,7 @@ Partial Public Class ProductEditForm
 
         af.Add(Es_Activar_Proporcion_8UltraCheckEditor)
         af.Add(Descripcion_Proporcion_8UltraTextEditor)
-        af.Add(PVP1_Proporcion_8UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Proporcion_8UltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Proporcion_8UltraMaskedEdit, Nothing, , RestriccionProporcion8)
         af.Add(PVP3_Proporcion_8UltraMaskedEdit, Nothing, , RestriccionProporcion8)
         af.Add(PVP4_Proporcion_8UltraMaskedEdit, Nothing, , RestriccionProporcion8)
@@ -128,7 +128,7 @@ Partial Public Class ProductEditForm
 
         af.Add(Es_Activar_Proporcion_9UltraCheckEditor)
         af.Add(Descripcion_Proporcion_9UltraTextEditor)
-        af.Add(PVP1_Proporcion_9UltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Proporcion_9UltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Proporcion_9UltraMaskedEdit, Nothing, , RestriccionProporcion9)
         af.Add(PVP3_Proporcion_9UltraMaskedEdit, Nothing, , RestriccionProporcion9)
         af.Add(PVP4_Proporcion_9UltraMaskedEdit, Nothing, , RestriccionProporcion9)
@@ -139,13 +139,13 @@ Partial Public Class ProductEditForm
 
         ' The combo prices follow the portion pattern. The optional combo prices use a separate
         ' restriction, so the two price rows can be ruled apart.
-        af.Add(PVP1_CombinadoUltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_CombinadoUltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_CombinadoUltraMaskedEdit, Nothing, , RestriccionCombinado)
         af.Add(PVP3_CombinadoUltraMaskedEdit, Nothing, , RestriccionCombinado)
         af.Add(PVP4_CombinadoUltraMaskedEdit, Nothing, , RestriccionCombinado)
         af.Add(PVP5_CombinadoUltraMaskedEdit, Nothing, , RestriccionCombinado)
 
-        af.Add(PVP1_Combinado_OpcionalUltraMaskedEdit, zModTipos.TipoRes.ResNum)
+        af.Add(PVP1_Combinado_OpcionalUltraMaskedEdit, zModTipos.TipoRes.Precio)
         af.Add(PVP2_Combinado_OpcionalUltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
         af.Add(PVP3_Combinado_OpcionalUltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
         af.Add(PVP4_Combinado_OpcionalUltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
@@ -159,15 +159,15 @@ Partial Public Class ProductEditForm
 
         ' The grid is registered as a whole with AddGrid before any column rule is added through
         ' AddGridR. Columns not listed below get no rule of their own here.
-        af.AddGrid(Lineas_CombinadoUltraGrid, zModTipos.TipoRes.TipoLibre)   'Líneas obligatorias 5
-        af.AddGridR(Lineas_CombinadoUltraGrid, "Codigo", zModTipos.TipoRes.NoTocar)
-        af.AddGridR(Lineas_CombinadoUltraGrid, "Linea", zModTipos.TipoRes.NoTocar)
-        af.AddGridR(Lineas_CombinadoUltraGrid, "Codigo_Proveedor", zModTipos.TipoRes.NoTocar)
-        af.AddGridR(Lineas_CombinadoUltraGrid, "Nombre_Proveedor", zModTipos.TipoRes.NoTocar)
+        af.AddGrid(Lineas_CombinadoUltraGrid, zModTipos.TipoRes.GridEditable)   'Líneas obligatorias 5
+        af.AddGridR(Lineas_CombinadoUltraGrid, "Codigo", zModTipos.TipoRes.ColumnaNoEditable)
+        af.AddGridR(Lineas_CombinadoUltraGrid, "Linea", zModTipos.TipoRes.ColumnaNoEditable)
+        af.AddGridR(Lineas_CombinadoUltraGrid, "Codigo_Proveedor", zModTipos.TipoRes.ColumnaNoEditable)
+        af.AddGridR(Lineas_CombinadoUltraGrid, "Nombre_Proveedor", zModTipos.TipoRes.ColumnaNoEditable)
         ' Unidades is the only grid column given a rule other than NoTocar, and the only one
         ' passing an extra argument (1).
-        af.AddGridR(Lineas_CombinadoUltraGrid, "Unidades", zModTipos.TipoRes.ResVacio, 1)
-        af.AddGridR(Lineas_CombinadoUltraGrid, "Tipo", zModTipos.TipoRes.NoTocar)
+        af.AddGridR(Lineas_CombinadoUltraGrid, "Unidades", zModTipos.TipoRes.Ninguna, 1)
+        af.AddGridR(Lineas_CombinadoUltraGrid, "Tipo", zModTipos.TipoRes.ColumnaNoEditable)
 
     End Sub
 #End Region

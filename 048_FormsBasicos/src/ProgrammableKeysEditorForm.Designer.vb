@@ -208,7 +208,7 @@ Partial Class ProgrammableKeysEditorForm
         Me.CargarButton.ConHover = True
         Me.CargarButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CargarButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CargarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cargar
+        Me.CargarButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.CargarButton.Image = Nothing
         Me.CargarButton.Location = New System.Drawing.Point(92, 125)
         Me.CargarButton.Name = "TellaNoBotonCargar"
@@ -218,7 +218,7 @@ Partial Class ProgrammableKeysEditorForm
         Me.CargarButton.TabStop = False
         Me.CargarButton.Text = "Cargar"
         Me.CargarButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CargarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cargar
+        Me.CargarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GuardarButton
         '
@@ -258,7 +258,7 @@ Partial Class ProgrammableKeysEditorForm
         Me.BorrarButton.TabStop = False
         Me.BorrarButton.Text = "Borrar"
         Me.BorrarButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BorrarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.BorrarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SalirButton
         '
@@ -457,7 +457,7 @@ Partial Class ProgrammableKeysEditorForm
         Me.CopiarButton.TabStop = False
         Me.CopiarButton.Text = "Copiar"
         Me.CopiarButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CopiarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.CopiarButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupBox2
         '

@@ -79,9 +79,9 @@ Partial Class ProgrammedKeysForm
         Me.DeleteLineButton.BackColor = System.Drawing.Color.Transparent
         Me.DeleteLineButton.ConHover = True
         Me.DeleteLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.DeleteLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Vista
+        Me.DeleteLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.DeleteLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminar16
+        Me.DeleteLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Eliminar
         Me.DeleteLineButton.Image = Nothing
         Me.DeleteLineButton.Location = New System.Drawing.Point(853, 354)
         Me.DeleteLineButton.Name = "TellaNoBotonBorrarLinea"
@@ -90,7 +90,7 @@ Partial Class ProgrammedKeysForm
         Me.DeleteLineButton.TabIndex = 4
         Me.DeleteLineButton.Text = Nothing
         Me.DeleteLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Eliminar
+        Me.DeleteLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'PanelInsertar
         '
@@ -141,15 +141,15 @@ Partial Class ProgrammedKeysForm
         Me.Tecla.CodTeclaProgramada = New Decimal(New Integer() {1, 0, 0, 0})
         Me.Tecla.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.HeaderBindingSource, "Texto1", True))
         Me.Tecla.DataBindings.Add(New System.Windows.Forms.Binding("Text2", Me.HeaderBindingSource, "Texto2", True))
-        Me.Tecla.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.DesPulsada
-        Me.Tecla.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Mini
+        Me.Tecla.EstadoPulsacion = CapaUtil.zModTiposTPV.EstadosPulsacion.Normal
+        Me.Tecla.EstiloTecla = CapaUtil.zModTiposTPV.EstilosTecla.Texto
         Me.Tecla.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Tecla.FontAlt = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Tecla.ForeColor = System.Drawing.Color.Black
-        Me.Tecla.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.TeclaVerde
-        Me.Tecla.Funcion = CapaUtil.ModTiposTpv.FuncionesTpv.Tecla_01
-        Me.Tecla.FuncionAlt = CapaUtil.ModTiposTpv.FuncionesTpv.Tecla_01
-        Me.Tecla.FuncionEspecial = CapaUtil.ModTiposTpv.UtilidadesEspecialesTpv.Tecla_Normal
+        Me.Tecla.FormaTecla = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
+        Me.Tecla.Funcion = CapaUtil.ModTiposTpv.FuncionesTpv.Vacia
+        Me.Tecla.FuncionAlt = CapaUtil.ModTiposTpv.FuncionesTpv.Vacia
+        Me.Tecla.FuncionEspecial = CapaUtil.ModTiposTpv.UtilidadesEspecialesTpv.Ninguna
         Me.Tecla.Location = New System.Drawing.Point(538, 16)
         Me.Tecla.Name = "Tecla"
         Me.Tecla.Size = New System.Drawing.Size(64, 64)
@@ -184,9 +184,9 @@ Partial Class ProgrammedKeysForm
         Me.MoveLineDownButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveLineDownButton.ConHover = True
         Me.MoveLineDownButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveLineDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Vista
+        Me.MoveLineDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.MoveLineDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveLineDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FleDn16
+        Me.MoveLineDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorAbajo
         Me.MoveLineDownButton.Image = Nothing
         Me.MoveLineDownButton.Location = New System.Drawing.Point(853, 421)
         Me.MoveLineDownButton.Name = "TellaNoBotonBajarLinea"
@@ -195,7 +195,7 @@ Partial Class ProgrammedKeysForm
         Me.MoveLineDownButton.TabIndex = 3
         Me.MoveLineDownButton.Text = Nothing
         Me.MoveLineDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveLineDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FechaDn
+        Me.MoveLineDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'TellaNoBotonSubirLinea
         '
@@ -203,9 +203,9 @@ Partial Class ProgrammedKeysForm
         Me.MoveLineUpButton.BackColor = System.Drawing.Color.Transparent
         Me.MoveLineUpButton.ConHover = True
         Me.MoveLineUpButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MoveLineUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Vista
+        Me.MoveLineUpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.MoveLineUpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoveLineUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FleUp16
+        Me.MoveLineUpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorArriba
         Me.MoveLineUpButton.Image = Nothing
         Me.MoveLineUpButton.Location = New System.Drawing.Point(853, 287)
         Me.MoveLineUpButton.Name = "TellaNoBotonSubirLinea"
@@ -214,7 +214,7 @@ Partial Class ProgrammedKeysForm
         Me.MoveLineUpButton.TabIndex = 2
         Me.MoveLineUpButton.Text = Nothing
         Me.MoveLineUpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveLineUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FechaUp
+        Me.MoveLineUpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaArriba
         '
         'TeclasProgramadas_LineasTellaNoGrid
         '

@@ -609,7 +609,7 @@ Partial Class ProgrammedPricesForm
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowColumnsButton, Me.SearchArticlesButton, Me.SearchProfileArticlesButton, Me.ClearAndExitButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.BASE_WINDOWS
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(984, 25)
         Me.ActionToolStrip.TabIndex = 33
         Me.ActionToolStrip.Text = "ToolStrip1"

@@ -637,7 +637,7 @@ Partial Class RapportEnviosPdfForm
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cargar
+        Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.LoadButton.Image = Nothing
         Me.LoadButton.Location = New System.Drawing.Point(26, 15)
         Me.LoadButton.Name = "btn_cargar"
@@ -646,7 +646,7 @@ Partial Class RapportEnviosPdfForm
         Me.LoadButton.TabIndex = 103
         Me.LoadButton.Text = "Cargar"
         Me.LoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cargar
+        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'RapportEnviosPdfForm
         '

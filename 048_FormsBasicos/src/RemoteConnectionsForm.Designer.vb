@@ -112,7 +112,7 @@ Partial Class RemoteConnectionsForm
         Me.btn_conectar.ConHover = True
         Me.btn_conectar.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btn_conectar.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.btn_conectar.Icono = CapaRecursos.BotonNaranja.IconoBoton.CONECTAR
+        Me.btn_conectar.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.btn_conectar.Image = Nothing
         Me.btn_conectar.Location = New System.Drawing.Point(472, 13)
         Me.btn_conectar.Name = "btn_conectar"
@@ -121,7 +121,7 @@ Partial Class RemoteConnectionsForm
         Me.btn_conectar.TabIndex = 13
         Me.btn_conectar.Text = "Conectar"
         Me.btn_conectar.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btn_conectar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Botón_ACEPTAR
+        Me.btn_conectar.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'Ayuda
         '
@@ -139,7 +139,7 @@ Partial Class RemoteConnectionsForm
         Me.Ayuda.TabIndex = 15
         Me.Ayuda.Text = "Ayuda"
         Me.Ayuda.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.Ayuda.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Botón_AYUDA
+        Me.Ayuda.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ayuda
         '
         'btn_salir
         '
@@ -157,7 +157,7 @@ Partial Class RemoteConnectionsForm
         Me.btn_salir.TabIndex = 12
         Me.btn_salir.Text = "SALIR"
         Me.btn_salir.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.btn_salir.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Botón_CANCELAR
+        Me.btn_salir.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'lbl_conexiones
         '

@@ -74,11 +74,11 @@ Partial Class SalonDesignForm
         Me.Calculator.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.Calculator.ColorTexto = System.Drawing.Color.Empty
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.VistaNaranja
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.EstiloNaranjaConBordeHilo
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.SinForma
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(84, 20)
         Me.Calculator.MargenDer = CType(3, Short)
@@ -161,7 +161,7 @@ Partial Class SalonDesignForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancel
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(18, 13)
         Me.CancelButton.Name = "ZBotonCancelar"
@@ -170,7 +170,7 @@ Partial Class SalonDesignForm
         Me.CancelButton.TabIndex = 87
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonGris
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SaveButton
         '
@@ -179,7 +179,7 @@ Partial Class SalonDesignForm
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Buscar
+        Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SaveButton.Image = Nothing
         Me.SaveButton.Location = New System.Drawing.Point(263, 13)
         Me.SaveButton.Name = "ZBotonAceptar"
@@ -188,7 +188,7 @@ Partial Class SalonDesignForm
         Me.SaveButton.TabIndex = 88
         Me.SaveButton.Text = "Guardar"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BotonNaranja
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'Panel1
         '

@@ -70,9 +70,9 @@ Partial Class SalonLayoutForm
         Me.ToggleUpDownButton.ConHover = True
         Me.ToggleUpDownButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ToggleUpDownButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ToggleUpDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.ToggleUpDownButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ToggleUpDownButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToggleUpDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ImageList_Color_24x24_Ampliado_1
+        Me.ToggleUpDownButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ToggleUpDownButton.Image = Nothing
         Me.ToggleUpDownButton.Location = New System.Drawing.Point(448, 3)
         Me.ToggleUpDownButton.Name = "TellaNoBotonSubirBajarPanel"
@@ -82,7 +82,7 @@ Partial Class SalonLayoutForm
         Me.ToggleUpDownButton.TabIndex = 16
         Me.ToggleUpDownButton.Text = Nothing
         Me.ToggleUpDownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ToggleUpDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.IconoImageList
+        Me.ToggleUpDownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'HelpButton
         '
@@ -91,7 +91,7 @@ Partial Class SalonLayoutForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.HelpButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
@@ -102,7 +102,7 @@ Partial Class SalonLayoutForm
         Me.HelpButton.TabIndex = 15
         Me.HelpButton.Text = "Ayuda"
         Me.HelpButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImagenYTexto
+        Me.HelpButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'InsertObjectButton
         '
@@ -111,7 +111,7 @@ Partial Class SalonLayoutForm
         Me.InsertObjectButton.ConHover = True
         Me.InsertObjectButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.InsertObjectButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.InsertObjectButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.InsertObjectButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.InsertObjectButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InsertObjectButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.InsertObjectButton.Image = Nothing
@@ -122,7 +122,7 @@ Partial Class SalonLayoutForm
         Me.InsertObjectButton.TabIndex = 14
         Me.InsertObjectButton.Text = "Insertar Objeto"
         Me.InsertObjectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InsertObjectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.InsertObjectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ExitButton
         '
@@ -131,9 +131,9 @@ Partial Class SalonLayoutForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.ExitButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Izquierda
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(359, 51)
         Me.ExitButton.Name = "ZBotonSalir"
@@ -142,7 +142,7 @@ Partial Class SalonLayoutForm
         Me.ExitButton.TabIndex = 13
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImageListIzquierda
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'LoadButton
         '
@@ -151,7 +151,7 @@ Partial Class SalonLayoutForm
         Me.LoadButton.ConHover = True
         Me.LoadButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.LoadButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.LoadButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.LoadButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LoadButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.LoadButton.Image = Nothing
@@ -162,7 +162,7 @@ Partial Class SalonLayoutForm
         Me.LoadButton.TabIndex = 12
         Me.LoadButton.Text = "Cargar"
         Me.LoadButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.LoadButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SaveButton
         '
@@ -171,7 +171,7 @@ Partial Class SalonLayoutForm
         Me.SaveButton.ConHover = True
         Me.SaveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SaveButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.SaveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.SaveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.SaveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SaveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.SaveButton.Image = Nothing
@@ -182,7 +182,7 @@ Partial Class SalonLayoutForm
         Me.SaveButton.TabIndex = 11
         Me.SaveButton.Text = "Guardar"
         Me.SaveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.SaveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FloorButton
         '
@@ -191,7 +191,7 @@ Partial Class SalonLayoutForm
         Me.FloorButton.ConHover = True
         Me.FloorButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.FloorButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.FloorButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.FloorButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.FloorButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FloorButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.FloorButton.Image = Nothing
@@ -202,7 +202,7 @@ Partial Class SalonLayoutForm
         Me.FloorButton.TabIndex = 10
         Me.FloorButton.Text = "Suelo"
         Me.FloorButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FloorButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.FloorButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'NumberButton
         '
@@ -211,7 +211,7 @@ Partial Class SalonLayoutForm
         Me.NumberButton.ConHover = True
         Me.NumberButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.NumberButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.NumberButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.NumberButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.NumberButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NumberButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.NumberButton.Image = Nothing
@@ -222,7 +222,7 @@ Partial Class SalonLayoutForm
         Me.NumberButton.TabIndex = 9
         Me.NumberButton.Text = "Numerar"
         Me.NumberButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NumberButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.NumberButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'DeleteButton
         '
@@ -231,9 +231,9 @@ Partial Class SalonLayoutForm
         Me.DeleteButton.ConHover = True
         Me.DeleteButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeleteButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.DeleteButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.DeleteButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.DeleteButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Papelera
+        Me.DeleteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Borrar
         Me.DeleteButton.Image = Nothing
         Me.DeleteButton.Location = New System.Drawing.Point(181, 3)
         Me.DeleteButton.Name = "ZBotonBorrar"
@@ -242,7 +242,7 @@ Partial Class SalonLayoutForm
         Me.DeleteButton.TabIndex = 8
         Me.DeleteButton.Text = "Borrar"
         Me.DeleteButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImageListTexto
+        Me.DeleteButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'InsertTableButton
         '
@@ -251,7 +251,7 @@ Partial Class SalonLayoutForm
         Me.InsertTableButton.ConHover = True
         Me.InsertTableButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.InsertTableButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.InsertTableButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.InsertTableButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.InsertTableButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.InsertTableButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.InsertTableButton.Image = Nothing
@@ -262,7 +262,7 @@ Partial Class SalonLayoutForm
         Me.InsertTableButton.TabIndex = 7
         Me.InsertTableButton.Text = "Insertar Mesa"
         Me.InsertTableButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.InsertTableButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.InsertTableButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FileOpenDialog
         '
@@ -488,7 +488,7 @@ Partial Class SalonLayoutForm
         Me.OkButton.ConHover = True
         Me.OkButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.OkButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.OkButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.OkButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.OkButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.OkButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Guardar
         Me.OkButton.Image = Nothing
@@ -500,7 +500,7 @@ Partial Class SalonLayoutForm
         Me.OkButton.TabIndex = 7
         Me.OkButton.Text = Nothing
         Me.OkButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.OkButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.ImageList
+        Me.OkButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'UpButton
         '
@@ -523,7 +523,7 @@ Partial Class SalonLayoutForm
         Me.MoveButton.ConHover = True
         Me.MoveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.MoveButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.MoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.MoveButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.MoveButton.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MoveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.MoveButton.Image = Nothing
@@ -535,7 +535,7 @@ Partial Class SalonLayoutForm
         Me.MoveButton.TabIndex = 5
         Me.MoveButton.Text = "Mover"
         Me.MoveButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.MoveButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'NumberPanel
         '
@@ -560,10 +560,10 @@ Partial Class SalonLayoutForm
         Me.NumberCalculator.CerosALaIzquierda = False
         Me.NumberCalculator.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.NumberCalculator.EnabledTeclas = True
-        Me.NumberCalculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Solido_Sin_Degradado
-        Me.NumberCalculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Platinum
+        Me.NumberCalculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.NumberCalculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.NumberCalculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.NumberCalculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redondeadas
+        Me.NumberCalculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.NumberCalculator.LabCal = ""
         Me.NumberCalculator.Location = New System.Drawing.Point(0, 1)
         Me.NumberCalculator.MargenDer = 3
@@ -606,7 +606,7 @@ Partial Class SalonLayoutForm
         Me.FloorPlan.zDetalleTextura = 1.0R
         Me.FloorPlan.zIntensidadColor = CType(0, Short)
         Me.FloorPlan.zModoEdicion = True
-        Me.FloorPlan.zRecursoFondoSalon = CapaUtil.Salon.EnumRecursosFondoSalon.Sin_Imagen_Solo_Color_FondoSalon
+        Me.FloorPlan.zRecursoFondoSalon = CapaUtil.Salon.EnumRecursosFondoSalon.Ninguno
         Me.FloorPlan.zRutaImagenFondo = ""
         '
         'ButtonGridPanel
@@ -645,7 +645,7 @@ Partial Class SalonLayoutForm
         Me.ColorsButton.ConHover = True
         Me.ColorsButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ColorsButton.Dock = System.Windows.Forms.DockStyle.Fill
-        Me.ColorsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.VistaPhP
+        Me.ColorsButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Nuevo
         Me.ColorsButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ColorsButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ColorsButton.Image = Nothing
@@ -656,7 +656,7 @@ Partial Class SalonLayoutForm
         Me.ColorsButton.TabIndex = 17
         Me.ColorsButton.Text = "Opciones Mesas"
         Me.ColorsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ColorsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Estandar
+        Me.ColorsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GeneralPanel
         '

@@ -141,7 +141,7 @@ Partial Class SelectScreenForm
         Me.SelectButton.TabIndex = 14
         Me.SelectButton.Text = "Seleccionar"
         Me.SelectButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Seleccionar
+        Me.SelectButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'ExitButton
         '
@@ -159,7 +159,7 @@ Partial Class SelectScreenForm
         Me.ExitButton.TabIndex = 11
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.No
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'BottomToolStrip
         '
@@ -576,7 +576,7 @@ Partial Class SelectScreenForm
         Me.MoreScreensButton.ConHover = True
         Me.MoreScreensButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.MoreScreensButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoreScreensButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Confirmar
+        Me.MoreScreensButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.MoreScreensButton.Image = Nothing
         Me.MoreScreensButton.Location = New System.Drawing.Point(659, 350)
         Me.MoreScreensButton.Name = "MasPantallas"
@@ -585,7 +585,7 @@ Partial Class SelectScreenForm
         Me.MoreScreensButton.TabIndex = 427
         Me.MoreScreensButton.Text = "Otras Pantallas"
         Me.MoreScreensButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoreScreensButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Expandir
+        Me.MoreScreensButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'GroupBox1
         '
@@ -723,7 +723,7 @@ Partial Class SelectScreenForm
         Me.MoreScreensButtonTwo.ConHover = True
         Me.MoreScreensButtonTwo.DialogResult = System.Windows.Forms.DialogResult.None
         Me.MoreScreensButtonTwo.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MoreScreensButtonTwo.Icono = CapaRecursos.BotonNaranja.IconoBoton.Confirmar
+        Me.MoreScreensButtonTwo.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.MoreScreensButtonTwo.Image = Nothing
         Me.MoreScreensButtonTwo.Location = New System.Drawing.Point(338, 140)
         Me.MoreScreensButtonTwo.Name = "MasPantallasDos"
@@ -732,7 +732,7 @@ Partial Class SelectScreenForm
         Me.MoreScreensButtonTwo.TabIndex = 428
         Me.MoreScreensButtonTwo.Text = "Otras Pantallas"
         Me.MoreScreensButtonTwo.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MoreScreensButtonTwo.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Expandir
+        Me.MoreScreensButtonTwo.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SelectScreenForm
         '

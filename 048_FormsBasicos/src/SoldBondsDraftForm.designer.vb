@@ -449,7 +449,7 @@ Partial Class SoldBondsDraftForm
         Me.MarkAllButton.ConHover = True
         Me.MarkAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.MarkAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.MarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Deshacer
+        Me.MarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.MarkAllButton.Image = Nothing
         Me.MarkAllButton.Location = New System.Drawing.Point(430, 11)
         Me.MarkAllButton.Name = "MarcarTodo"
@@ -458,7 +458,7 @@ Partial Class SoldBondsDraftForm
         Me.MarkAllButton.TabIndex = 82
         Me.MarkAllButton.Text = "Marcar Todo"
         Me.MarkAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.MarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Deshacer
+        Me.MarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'UnmarkAllButton
         '
@@ -467,7 +467,7 @@ Partial Class SoldBondsDraftForm
         Me.UnmarkAllButton.ConHover = True
         Me.UnmarkAllButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.UnmarkAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UnmarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Deshacer
+        Me.UnmarkAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.UnmarkAllButton.Image = Nothing
         Me.UnmarkAllButton.Location = New System.Drawing.Point(628, 11)
         Me.UnmarkAllButton.Name = "DesmarcarTodo"
@@ -476,7 +476,7 @@ Partial Class SoldBondsDraftForm
         Me.UnmarkAllButton.TabIndex = 83
         Me.UnmarkAllButton.Text = "Desmarcar Todo"
         Me.UnmarkAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UnmarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Deshacer
+        Me.UnmarkAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'DeleteSelectedButton
         '
@@ -485,7 +485,7 @@ Partial Class SoldBondsDraftForm
         Me.DeleteSelectedButton.ConHover = True
         Me.DeleteSelectedButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeleteSelectedButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteSelectedButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Deshacer
+        Me.DeleteSelectedButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.DeleteSelectedButton.Image = Nothing
         Me.DeleteSelectedButton.Location = New System.Drawing.Point(826, 11)
         Me.DeleteSelectedButton.Name = "CobrarSeleccion"
@@ -494,7 +494,7 @@ Partial Class SoldBondsDraftForm
         Me.DeleteSelectedButton.TabIndex = 84
         Me.DeleteSelectedButton.Text = "Borrar Bonos Seleccionados"
         Me.DeleteSelectedButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteSelectedButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Deshacer
+        Me.DeleteSelectedButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'ExitButton
         '
@@ -512,7 +512,7 @@ Partial Class SoldBondsDraftForm
         Me.ExitButton.TabIndex = 85
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cerrar
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'SoldBondsDraftForm
         '

@@ -74,7 +74,7 @@ Partial Class SpecialPasswordForm
         Me.ConfirmButton.BackColor = System.Drawing.Color.Transparent
         Me.ConfirmButton.ConHover = True
         Me.ConfirmButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ConfirmButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloBoton_1
+        Me.ConfirmButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ConfirmButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ConfirmButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ConfirmButton.Image = Nothing
@@ -93,7 +93,7 @@ Partial Class SpecialPasswordForm
         Me.CancelButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.EstiloBoton_1
+        Me.CancelButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelButton.Image = Nothing
@@ -120,10 +120,10 @@ Partial Class SpecialPasswordForm
         Me.Calculator.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.Calculator.CerosALaIzquierda = False
         Me.Calculator.EnabledTeclas = True
-        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.TeclasEstiloMac
-        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Visual_2
+        Me.Calculator.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.Calculator.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.Calculator.ForeColorPantalla = System.Drawing.Color.White
-        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Normal
+        Me.Calculator.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.Calculator.LabCal = ""
         Me.Calculator.Location = New System.Drawing.Point(8, 16)
         Me.Calculator.MargenDer = 3

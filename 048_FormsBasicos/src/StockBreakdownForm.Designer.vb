@@ -727,7 +727,7 @@ Partial Class StockBreakdownForm
         Me.BreakdownButton.TabIndex = 84
         Me.BreakdownButton.Text = "Desglose"
         Me.BreakdownButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.BreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Filtrar
+        Me.BreakdownButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'btnSalir
         '
@@ -745,7 +745,7 @@ Partial Class StockBreakdownForm
         Me.ExitButton.TabIndex = 85
         Me.ExitButton.Text = "Salir"
         Me.ExitButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cerrar
+        Me.ExitButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Salir
         '
         'Panel1
         '

@@ -181,7 +181,7 @@ Partial Class SuggestionsForm
         Me.ClearAllButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearAllButton.ConHover = True
         Me.ClearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_foco
+        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ClearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.ClearAllButton.Image = Nothing
@@ -192,7 +192,7 @@ Partial Class SuggestionsForm
         Me.ClearAllButton.TabIndex = 77
         Me.ClearAllButton.Text = "Todo"
         Me.ClearAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinTipo
+        Me.ClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'ClearLineButton
         '
@@ -200,7 +200,7 @@ Partial Class SuggestionsForm
         Me.ClearLineButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearLineButton.ConHover = True
         Me.ClearLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_foco
+        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ClearLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.NINGUNO
         Me.ClearLineButton.Image = Nothing
@@ -211,7 +211,7 @@ Partial Class SuggestionsForm
         Me.ClearLineButton.TabIndex = 76
         Me.ClearLineButton.Text = "Linea"
         Me.ClearLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.SinTipo
+        Me.ClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Ninguno
         '
         'FirstButton
         '
@@ -219,9 +219,9 @@ Partial Class SuggestionsForm
         Me.FirstButton.BackColor = System.Drawing.Color.Transparent
         Me.FirstButton.ConHover = True
         Me.FirstButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_foco
+        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.FirstButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Izda_a_Inicio
+        Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.FirstButton.Image = Nothing
         Me.FirstButton.Location = New System.Drawing.Point(653, 93)
         Me.FirstButton.Name = "zbtn_Inicio"
@@ -230,7 +230,7 @@ Partial Class SuggestionsForm
         Me.FirstButton.TabIndex = 75
         Me.FirstButton.Text = Nothing
         Me.FirstButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Izda_a_Final
+        Me.FirstButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'LastButton
         '
@@ -238,9 +238,9 @@ Partial Class SuggestionsForm
         Me.LastButton.BackColor = System.Drawing.Color.Transparent
         Me.LastButton.ConHover = True
         Me.LastButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_foco
+        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LastButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Dcha_a_Final
+        Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.LastButton.Image = Nothing
         Me.LastButton.Location = New System.Drawing.Point(653, 327)
         Me.LastButton.Name = "zbtn_Ultima"
@@ -249,7 +249,7 @@ Partial Class SuggestionsForm
         Me.LastButton.TabIndex = 74
         Me.LastButton.Text = Nothing
         Me.LastButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.LastButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Dcha_a_Final
+        Me.LastButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'NextButton
         '
@@ -257,9 +257,9 @@ Partial Class SuggestionsForm
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_foco
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cuadrado_Dcha_Negro_Fin
+        Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorFinHorizontal
         Me.NextButton.Image = Nothing
         Me.NextButton.Location = New System.Drawing.Point(653, 293)
         Me.NextButton.Name = "zbtn_Siguiente"
@@ -268,7 +268,7 @@ Partial Class SuggestionsForm
         Me.NextButton.TabIndex = 73
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cuadrado_Dcha_Negro_Fin
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaFinHorizontal
         '
         'PreviousButton
         '
@@ -276,9 +276,9 @@ Partial Class SuggestionsForm
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Sin_foco
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Flecha_Izda_Negro_Fin
+        Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorInicioHorizontal
         Me.PreviousButton.Image = Nothing
         Me.PreviousButton.Location = New System.Drawing.Point(654, 127)
         Me.PreviousButton.Name = "zbtn_Anterior"
@@ -287,7 +287,7 @@ Partial Class SuggestionsForm
         Me.PreviousButton.TabIndex = 72
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Flecha_Izda_Negro_Fin
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaInicioHorizontal
         '
         'DescripcionLabel
         '
@@ -394,7 +394,7 @@ Partial Class SuggestionsForm
         Me.DepartmentPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentPluContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Estandar
-        Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SinSeleccion
+        Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'PlusContainer
         '
@@ -423,7 +423,7 @@ Partial Class SuggestionsForm
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
         Me.PlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Estandar
-        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.SinSeleccion
+        Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'Panel1
         '

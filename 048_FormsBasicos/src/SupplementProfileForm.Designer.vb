@@ -239,7 +239,7 @@ Partial Class SupplementProfileForm
         Me.ClearAllButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearAllButton.ConHover = True
         Me.ClearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Lupa
+        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ClearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ClearAllButton.Image = Nothing
@@ -258,7 +258,7 @@ Partial Class SupplementProfileForm
         Me.ClearLineButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearLineButton.ConHover = True
         Me.ClearLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Lupa
+        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.ClearLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ClearLineButton.Image = Nothing
@@ -277,7 +277,7 @@ Partial Class SupplementProfileForm
         Me.FirstButton.BackColor = System.Drawing.Color.Transparent
         Me.FirstButton.ConHover = True
         Me.FirstButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Lupa
+        Me.FirstButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.FirstButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FirstButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Primero
         Me.FirstButton.Image = Nothing
@@ -296,7 +296,7 @@ Partial Class SupplementProfileForm
         Me.LastButton.BackColor = System.Drawing.Color.Transparent
         Me.LastButton.ConHover = True
         Me.LastButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Lupa
+        Me.LastButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.LastButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LastButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ultimo
         Me.LastButton.Image = Nothing
@@ -315,7 +315,7 @@ Partial Class SupplementProfileForm
         Me.NextButton.BackColor = System.Drawing.Color.Transparent
         Me.NextButton.ConHover = True
         Me.NextButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Lupa
+        Me.NextButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.NextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.NextButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Siguiente
         Me.NextButton.Image = Nothing
@@ -326,7 +326,7 @@ Partial Class SupplementProfileForm
         Me.NextButton.TabIndex = 73
         Me.NextButton.Text = Nothing
         Me.NextButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Siguiente
+        Me.NextButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Avanzar
         '
         'PreviousButton
         '
@@ -334,7 +334,7 @@ Partial Class SupplementProfileForm
         Me.PreviousButton.BackColor = System.Drawing.Color.Transparent
         Me.PreviousButton.ConHover = True
         Me.PreviousButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Lupa
+        Me.PreviousButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Normal
         Me.PreviousButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.PreviousButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anterior
         Me.PreviousButton.Image = Nothing
@@ -345,7 +345,7 @@ Partial Class SupplementProfileForm
         Me.PreviousButton.TabIndex = 72
         Me.PreviousButton.Text = Nothing
         Me.PreviousButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Anterior
+        Me.PreviousButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Retroceder
         '
         'DescripcionLabel
         '
@@ -456,7 +456,7 @@ Partial Class SupplementProfileForm
         Me.DepartmentPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentPluContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.NombreYPrecio
-        Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Simple
+        Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'PluContainer
         '
@@ -485,7 +485,7 @@ Partial Class SupplementProfileForm
         Me.PluContainer.TamanyoBordePLUs = 1
         Me.PluContainer.Text = "ZContenedorPLUs2"
         Me.PluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.NombreYPrecio
-        Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Simple
+        Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'Panel1
         '

@@ -47,7 +47,7 @@ Partial Class TariffCopyForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ICONO_CANCEL
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(9, 6)
         Me.CancelButton.Name = "btn_cancelar"
@@ -56,7 +56,7 @@ Partial Class TariffCopyForm
         Me.CancelButton.TabIndex = 0
         Me.CancelButton.Text = "Cancelar"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BOTON_CANCELAR
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'AcceptButton
         '
@@ -65,7 +65,7 @@ Partial Class TariffCopyForm
         Me.AcceptButton.ConHover = True
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ICONO_ACEPTAR
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(242, 6)
         Me.AcceptButton.Name = "btn_aceptar"
@@ -74,7 +74,7 @@ Partial Class TariffCopyForm
         Me.AcceptButton.TabIndex = 1
         Me.AcceptButton.Text = "Aceptar"
         Me.AcceptButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BOTON_OK
+        Me.AcceptButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Aceptar
         '
         'SearchRateButton
         '
@@ -130,7 +130,7 @@ Partial Class TariffCopyForm
         Me.KeyboardButton.ConHover = True
         Me.KeyboardButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.KeyboardButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.ICONO_Buscar
+        Me.KeyboardButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.KeyboardButton.Image = Nothing
         Me.KeyboardButton.Location = New System.Drawing.Point(126, 6)
         Me.KeyboardButton.Name = "btn_Teclado"
@@ -139,7 +139,7 @@ Partial Class TariffCopyForm
         Me.KeyboardButton.TabIndex = 115
         Me.KeyboardButton.Text = "Teclado"
         Me.KeyboardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.BOTON_TECLADO
+        Me.KeyboardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'FormModMasiva_CrearTarifas
         '

@@ -120,7 +120,7 @@ Partial Class TerminalChangeForm
         Me.AcceptButton.ConHover = true
         Me.AcceptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.AcceptButton.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.GreenCheck_SinFondo
+        Me.AcceptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Aceptar
         Me.AcceptButton.Image = Nothing
         Me.AcceptButton.Location = New System.Drawing.Point(375, 14)
         Me.AcceptButton.Name = "BotonAceptar"
@@ -138,7 +138,7 @@ Partial Class TerminalChangeForm
         Me.CancelButton.ConHover = true
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.RedCross_SinFondo
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(22, 14)
         Me.CancelButton.Name = "BotonCancelar"
@@ -156,7 +156,7 @@ Partial Class TerminalChangeForm
         Me.HelpButton.ConHover = true
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0,Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.InterrogacionNaranja
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ayuda
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(199, 14)
         Me.HelpButton.Name = "Ayuda"

@@ -23,11 +23,11 @@ Partial Public Class TerminalConfigForm
 
         ' Lookup for the Turno column: searches Turnos by Codigo and puts the matching Descripcion
         ' into this row's Descripcion column, so that column has to stay in the grid.
-        Dim zrTurno As New zClsRestriccion(zModTipos.TipoRes.GridBusqueda) With {.ColumnaBotonBusqueda = True, .SQL_Tabla = "Turnos", .SQL_Columnas = "Codigo,Descripcion", .GridInfo_Tabla = "Turnos",
+        Dim zrTurno As New zClsRestriccion(zModTipos.TipoRes.GridNoEditable) With {.ColumnaBotonBusqueda = True, .SQL_Tabla = "Turnos", .SQL_Columnas = "Codigo,Descripcion", .GridInfo_Tabla = "Turnos",
                                                                                  .GridInfo_Buscar = "Codigo", .GridInfo_Mostrar = "Descripcion", .GridInfo_ColumnaDestino = "Descripcion"}
         ' One instance is shared by every copy and repetition count editor below, so a change here
         ' alters all five.
-        Dim zrDescuento As New zClsRestriccion(zModTipos.TipoRes.Decimal) With {.MostrarMoneda = False}
+        Dim zrDescuento As New zClsRestriccion(zModTipos.TipoRes.Precio) With {.MostrarMoneda = False}
 
         With zFocos
             .Add(Codigo)
@@ -51,12 +51,12 @@ Partial Public Class TerminalConfigForm
 
 
             'Además del control, introducimos el rm
-            .AddGrid(TabsGrid, zModTipos.TipoRes.GridParaTabsTpv)
+            .AddGrid(TabsGrid, zModTipos.TipoRes.GridEditable)
             ' Codigo and Linea share the ordinal type, unlike the description column.
-            .AddGridR(TabsGrid, "Codigo", zModTipos.TipoRes.GridParaTabsTpv_Ordinal)
-            .AddGridR(TabsGrid, "Linea", zModTipos.TipoRes.GridParaTabsTpv_Ordinal)
+            .AddGridR(TabsGrid, "Codigo", zModTipos.TipoRes.Numerico9)
+            .AddGridR(TabsGrid, "Linea", zModTipos.TipoRes.Numerico9)
             .AddGridR(TabsGrid, "Turno", , , zrTurno)
-            .AddGridR(TabsGrid, "Descripcion", zModTipos.TipoRes.GridParaTabsTpv_Desc)
+            .AddGridR(TabsGrid, "Descripcion", zModTipos.TipoRes.Ninguna)
             .AddGridR(TabsGrid, "Tipo_Precio", , 1)
 
             ' Each selector is followed by its count editors. These are numeric with third
@@ -103,7 +103,7 @@ Partial Public Class TerminalConfigForm
             .Add(Texto_Display_Linea_Final1)
             .Add(Texto_Display_Linea_Final2)
             ' Registered as a time value, unlike the display text fields around it.
-            .Add(Tiempo_Display_Mensaje_Cortesia, zModTipos.TipoRes.Tiempo)
+            .Add(Tiempo_Display_Mensaje_Cortesia, zModTipos.TipoRes.HoraMin)
             .Add(VisualizacionDisplayPeso)
             .Add(BorrarDisplayDespuesDeTicket)
 

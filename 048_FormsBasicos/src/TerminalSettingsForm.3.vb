@@ -17,7 +17,7 @@ Partial Public Class TerminalSettingsForm
         ' Lookup rule for the shift grid's Turno column. It searches Turnos by Codigo and writes
         ' the matching Descripcion into the grid column of the same name.
         Dim R1 As zClsRestriccion
-        R1 = New zClsRestriccion(TipoRes.Logico)
+        R1 = New zClsRestriccion(TipoRes.Ninguna)
         ' Shows a search button in the cell so a shift can be picked from Turnos instead of typed.
         R1.ColumnaBotonBusqueda = True
         R1.SQL_Tabla = "Turnos"
@@ -32,7 +32,7 @@ Partial Public Class TerminalSettingsForm
         ' A single instance is shared by the ticket, receipt, order and ImpAux_PresupuestosTpv
         ' editors, so any change to it reaches all five fields.
         Dim INu As zClsRestriccion
-        INu = New zClsRestriccion(TipoRes.NuAlbaran)
+        INu = New zClsRestriccion(TipoRes.Numerico9)
         ' These fields hold document numbers, not amounts, so no currency is shown.
         INu.MostrarMoneda = False
 
@@ -49,11 +49,11 @@ Partial Public Class TerminalSettingsForm
         Foco.Add(Terminal_Bloqueado, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Motivo_Bloqueo, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(TerminalMasterCaja, TipoRes.Texto, Nothing, Nothing)
-        Foco.Add(Codigo_Local, TipoRes.NuEntero, Nothing, Nothing)
-        Foco.Add(Almacen_Salida, TipoRes.NuEntero, Nothing, Nothing)
-        Foco.Add(Almacen_Salida_Comandas_Externas, TipoRes.NuEntero, Nothing, Nothing)
-        Foco.Add(Motivo_Regularizacion, TipoRes.NuEntero, Nothing, Nothing)
-        Foco.Add(Tiempo_Bloqueo_Automatico, TipoRes.Tiempo, Nothing, Nothing)
+        Foco.Add(Codigo_Local, TipoRes.Numerico9, Nothing, Nothing)
+        Foco.Add(Almacen_Salida, TipoRes.Numerico9, Nothing, Nothing)
+        Foco.Add(Almacen_Salida_Comandas_Externas, TipoRes.Numerico9, Nothing, Nothing)
+        Foco.Add(Motivo_Regularizacion, TipoRes.Numerico9, Nothing, Nothing)
+        Foco.Add(Tiempo_Bloqueo_Automatico, TipoRes.HoraMin, Nothing, Nothing)
         Foco.Add(Password_Bloqueo, TipoRes.Texto, "0000", Nothing)
 
         Foco.Add(Opcion_AnularApuntesCaja, TipoRes.Texto, 1, Nothing)
@@ -64,13 +64,13 @@ Partial Public Class TerminalSettingsForm
 
         Foco.Add(ChannelNameEditor, TipoRes.Texto, Nothing, Nothing)
         ' The primary and secondary ticket editors share INu and the same default of 0.
-        Foco.Add(TicketsNumericEditor, TipoRes.NuEntero, 0, INu)
-        Foco.Add(TicketsNumericEditorSecondary, TipoRes.NuEntero, 0, INu)
-        Foco.Add(ReceiptsNumericEditor, TipoRes.NuEntero, 0, INu)
+        Foco.Add(TicketsNumericEditor, TipoRes.Numerico9, 0, INu)
+        Foco.Add(TicketsNumericEditorSecondary, TipoRes.Numerico9, 0, INu)
+        Foco.Add(ReceiptsNumericEditor, TipoRes.Numerico9, 0, INu)
 
         Foco.Add(SeriesPrefixEditor, TipoRes.Texto, Nothing, Nothing)
-        Foco.Add(OrdersNumericEditor, TipoRes.NuEntero, 0, INu)
-        Foco.Add(ImpAux_PresupuestosTpv, TipoRes.NuEntero, 0, INu)
+        Foco.Add(OrdersNumericEditor, TipoRes.Numerico9, 0, INu)
+        Foco.Add(ImpAux_PresupuestosTpv, TipoRes.Numerico9, 0, INu)
 
         Foco.Add(ImpAuxTextEditor, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(OpcionParaCerrarAlCobrar, TipoRes.Texto, 0, Nothing)
@@ -78,20 +78,20 @@ Partial Public Class TerminalSettingsForm
 
         ' The grid itself is registered first. Each AddGridR call below then attaches a rule to
         ' one named column of ItemGrid.
-        Foco.AddGrid(ItemGrid, TipoRes.MaxLocal, Nothing)
+        Foco.AddGrid(ItemGrid, TipoRes.GridEditable, Nothing)
         Foco.AddGridR(ItemGrid, "Codigo", TipoRes.Entero, Nothing, Nothing)
         Foco.AddGridR(ItemGrid, "Linea", TipoRes.Entero, Nothing, Nothing)
         ' The only grid column with a lookup. Picking a shift here fills Descripcion through R1.
         Foco.AddGridR(ItemGrid, "Turno", TipoRes.Texto, Nothing, R1)
         ' Registered as Nombre because R1 fills this column from Turnos.Descripcion.
-        Foco.AddGridR(ItemGrid, "Descripcion", TipoRes.Nombre, Nothing, Nothing)
+        Foco.AddGridR(ItemGrid, "Descripcion", TipoRes.Ninguna, Nothing, Nothing)
         ' New shift rows start with a price type of 1.
         Foco.AddGridR(ItemGrid, "Tipo_Precio", TipoRes.Texto, 1, Nothing)
 
 
         Foco.Add(Enviar_Recaudacion_Cierre_Dia, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Enviar_Recaudacion_PorEmail_AlCierre, TipoRes.Texto, Nothing, Nothing)
-        Foco.Add(Codigo_Config_Email, TipoRes.NuEntero, 0, Nothing)
+        Foco.Add(Codigo_Config_Email, TipoRes.Numerico9, 0, Nothing)
 
         Foco.Add(Exportar_Datos_Cierre_Dia, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Codigo_Plantilla_Export_Datos, TipoRes.Texto, Nothing, Nothing)
@@ -106,7 +106,7 @@ Partial Public Class TerminalSettingsForm
         Foco.Add(Aparca_Tic_Empleado, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Coment_Tic_Aparcados, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Imprimir_Comprobante_Aparcar, TipoRes.Texto, Nothing, Nothing)
-        Foco.Add(Impresora_Comprobante_Tic_Aparc, TipoRes.NuEntero, Nothing, Nothing)
+        Foco.Add(Impresora_Comprobante_Tic_Aparc, TipoRes.Numerico9, Nothing, Nothing)
         Foco.Add(Referencia_TicAparcado, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Comentario_Repeticiones_TicFac, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Numero_Max_Repeticiones_TicFac, TipoRes.Texto, Nothing, Nothing)
@@ -139,7 +139,7 @@ Partial Public Class TerminalSettingsForm
         Foco.Add(Informes_Codigo_Desc, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Numeracion_Informes, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Perfil_Plus, TipoRes.Texto, 0, Nothing)
-        Foco.Add(Descuento, TipoRes.Minimo, Nothing, Nothing)
+        Foco.Add(Descuento, TipoRes.Unidades, Nothing, Nothing)
         Foco.Add(Camarero_Defecto, TipoRes.Texto, Nothing, Nothing)
 
         Foco.Add(MaxiPantalla_Defecto, TipoRes.Texto, 0, Nothing)
@@ -181,9 +181,9 @@ Partial Public Class TerminalSettingsForm
 
         ' Registered as Impresora, unlike the Impresora_* fields above, which are Texto with a
         ' default of 0.
-        Foco.Add(Imp_Aviso_Caja1, TipoRes.Impresora, Nothing, Nothing)
-        Foco.Add(Imp_Aviso_Caja2, TipoRes.Impresora, Nothing, Nothing)
-        Foco.Add(Imp_Aviso_Caja3, TipoRes.Impresora, Nothing, Nothing)
+        Foco.Add(Imp_Aviso_Caja1, TipoRes.Ninguna, Nothing, Nothing)
+        Foco.Add(Imp_Aviso_Caja2, TipoRes.Ninguna, Nothing, Nothing)
+        Foco.Add(Imp_Aviso_Caja3, TipoRes.Ninguna, Nothing, Nothing)
         ' Display texts come in pairs, one per display line, for the opening, courtesy and closing
         ' messages.
         Foco.Add(Texto_Display_Linea_Inicial1, TipoRes.Texto, Nothing, Nothing)
@@ -194,7 +194,7 @@ Partial Public Class TerminalSettingsForm
         Foco.Add(Texto_Display_Linea_Final2, TipoRes.Texto, Nothing, Nothing)
         ' Registered as Tiempo, like Tiempo_Bloqueo_Automatico, so it is validated as a time value
         ' rather than free text.
-        Foco.Add(Tiempo_Display_Mensaje_Cortesia, TipoRes.Tiempo, Nothing, Nothing)
+        Foco.Add(Tiempo_Display_Mensaje_Cortesia, TipoRes.HoraMin, Nothing, Nothing)
 
         Foco.Add(VisualizacionDisplayPeso, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(BorrarDisplayDespuesDeTicket, TipoRes.Texto, Nothing, Nothing)
@@ -209,14 +209,14 @@ Partial Public Class TerminalSettingsForm
         Foco.Add(Pago_Directo, TipoRes.Texto, 1, Nothing)
         Foco.Add(Forma_Pago_Directo_Tarjeta, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(Serie_Albaranes, TipoRes.Texto, Nothing, Nothing)
-        Foco.Add(Impresora_DocumentosGestion, TipoRes.NuEntero, 0, Nothing)
+        Foco.Add(Impresora_DocumentosGestion, TipoRes.Numerico9, 0, Nothing)
         Foco.Add(Perfil_ColoresTPV, TipoRes.Texto, Nothing, Nothing)
 
         Foco.Add(ServidorSQLCAT, TipoRes.Texto, Nothing, Nothing)
         Foco.Add(ServidorSQLTAC, TipoRes.Texto, Nothing, Nothing)
 
-        Foco.Add(Codigo_Comunicaciones, TipoRes.NuEntero, Nothing, Nothing)
-        Foco.Add(Codigo_TerminalComunicaciones, TipoRes.NuEntero, Nothing, Nothing)
+        Foco.Add(Codigo_Comunicaciones, TipoRes.Numerico9, Nothing, Nothing)
+        Foco.Add(Codigo_TerminalComunicaciones, TipoRes.Numerico9, Nothing, Nothing)
 
 
     End Sub

@@ -17,7 +17,7 @@ Partial Class TerminalSettingsForm2
 
         ' Search-button rule for the Turno column of PriceTypeGrid. It searches the Turnos table
         ' on Codigo and writes the matching Descripcion into the row's "Descripcion" column.
-        Dim do_Restri_Turno As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.btn_VentanaBusqueda)
+        Dim do_Restri_Turno As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.ColumnaBotonBusqueda)
         do_Restri_Turno.ColumnaBotonBusqueda = True
         do_Restri_Turno.SQL_Tabla = "Turnos"
         do_Restri_Turno.SQL_Columnas = "Codigo,Descripcion"
@@ -28,7 +28,7 @@ Partial Class TerminalSettingsForm2
 
         ' This single do_BuscarDepartamentos instance is shared by every numeric editor registered
         ' with it below. Any change to it, such as MostrarMoneda, applies to all of them at once.
-        Dim do_BuscarDepartamentos = New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.uceTextoNumericoLimite)
+        Dim do_BuscarDepartamentos = New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Numerico9)
         do_BuscarDepartamentos.MostrarMoneda = False
 
         as_FocoService.Add(Codigo)
@@ -39,10 +39,10 @@ Partial Class TerminalSettingsForm2
         as_FocoService.Add(TerminalMasterCaja)
 
         ' These four use the ucegridActivoEn kind with no third argument.
-        as_FocoService.Add(Codigo_Local, CapaUtil.zModTipos.TipoRes.ucegridActivoEn)
-        as_FocoService.Add(Almacen_Salida, CapaUtil.zModTipos.TipoRes.ucegridActivoEn)
-        as_FocoService.Add(Almacen_Salida_Comandas_Externas, CapaUtil.zModTipos.TipoRes.ucegridActivoEn)
-        as_FocoService.Add(Motivo_Regularizacion, CapaUtil.zModTipos.TipoRes.ucegridActivoEn)
+        as_FocoService.Add(Codigo_Local, CapaUtil.zModTipos.TipoRes.Ninguna)
+        as_FocoService.Add(Almacen_Salida, CapaUtil.zModTipos.TipoRes.Ninguna)
+        as_FocoService.Add(Almacen_Salida_Comandas_Externas, CapaUtil.zModTipos.TipoRes.Ninguna)
+        as_FocoService.Add(Motivo_Regularizacion, CapaUtil.zModTipos.TipoRes.Ninguna)
 
         ' The printer selectors all get 0 as their third argument.
         as_FocoService.Add(Impresora_Cajon, , 0)
@@ -61,22 +61,22 @@ Partial Class TerminalSettingsForm2
         ' These editors all use the same kind, third argument 0 and shared restriction. Changing
         ' any one of the three for one editor means passing a separate value or a separate
         ' restriction instance.
-        as_FocoService.Add(ImpresoraTicketsEditor, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
-        as_FocoService.Add(VendingSecondNumericEditor, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
-        as_FocoService.Add(ImpresoraComprobanteTicEditor, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(ImpresoraTicketsEditor, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(VendingSecondNumericEditor, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(ImpresoraComprobanteTicEditor, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
         as_FocoService.Add(TextEditor2)
-        as_FocoService.Add(BarDesignSecondNumeric, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
-        as_FocoService.Add(VendingCierreNumericEditor, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
-        as_FocoService.Add(BarDesignNumericEditor, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(BarDesignSecondNumeric, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(VendingCierreNumericEditor, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(BarDesignNumericEditor, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
         as_FocoService.Add(TextEditor3)
-        as_FocoService.Add(ConsumicionNumeric, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
-        as_FocoService.Add(ImpAux_PresupuestosTpv, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(ConsumicionNumeric, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(ImpAux_PresupuestosTpv, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
 
         as_FocoService.Add(SerieFraCliente)
-        as_FocoService.Add(DeliveryNoteNumericEditor, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
-        as_FocoService.Add(FirstNumericEditor, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(DeliveryNoteNumericEditor, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(FirstNumericEditor, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
         as_FocoService.Add(NinthTextEditor)
-        as_FocoService.Add(CustomerNumericEditor, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0, do_BuscarDepartamentos)
+        as_FocoService.Add(CustomerNumericEditor, CapaUtil.zModTipos.TipoRes.Ninguna, 0, do_BuscarDepartamentos)
 
         as_FocoService.Add(ConCliente_PermitirFacSim)
         as_FocoService.Add(ConCliente_PermitirAlbaran)
@@ -88,23 +88,23 @@ Partial Class TerminalSettingsForm2
 
         ' The grid is registered as a whole before its column rules, which are then added by
         ' column key.
-        as_FocoService.AddGrid(PriceTypeGrid, CapaUtil.zModTipos.TipoRes.ugGridEdicion)
+        as_FocoService.AddGrid(PriceTypeGrid, CapaUtil.zModTipos.TipoRes.GridEditable)
         ' Codigo and Linea are read-only, so only Turno, Descripcion and Tipo_Precio are editable
         ' per row.
-        as_FocoService.AddGridR(PriceTypeGrid, "Codigo", CapaUtil.zModTipos.TipoRes.ugColumnaSoloLectura)
-        as_FocoService.AddGridR(PriceTypeGrid, "Linea", CapaUtil.zModTipos.TipoRes.ugColumnaSoloLectura)
+        as_FocoService.AddGridR(PriceTypeGrid, "Codigo", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
+        as_FocoService.AddGridR(PriceTypeGrid, "Linea", CapaUtil.zModTipos.TipoRes.ColumnaNoEditable)
 
         ' Turno takes its value through the Turnos search rule, with no kind or third argument of
         ' its own.
         as_FocoService.AddGridR(PriceTypeGrid, "Turno", , , do_Restri_Turno)
         ' Descripcion is the destination column of the Turno lookup, so its key must match
         ' GridInfo_ColumnaDestino.
-        as_FocoService.AddGridR(PriceTypeGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.ugColumnaTexto)
+        as_FocoService.AddGridR(PriceTypeGrid, "Descripcion", CapaUtil.zModTipos.TipoRes.Ninguna)
         ' Tipo_Precio gets 1 as its third argument, unlike the defaultless columns above.
         as_FocoService.AddGridR(PriceTypeGrid, "Tipo_Precio", , 1)
         as_FocoService.Add(Enviar_Recaudacion_Cierre_Dia)
         as_FocoService.Add(Enviar_Recaudacion_PorEmail_AlCierre)
-        as_FocoService.Add(Codigo_Config_Email, CapaUtil.zModTipos.TipoRes.ucegridActivoEn, 0)
+        as_FocoService.Add(Codigo_Config_Email, CapaUtil.zModTipos.TipoRes.Ninguna, 0)
         as_FocoService.Add(Exportar_Datos_Cierre_Dia)
         as_FocoService.Add(Codigo_Plantilla_Export_Datos)
         as_FocoService.Add(Actualizar_Almacen_En_Cierre)
@@ -118,7 +118,7 @@ Partial Class TerminalSettingsForm2
         as_FocoService.Add(Aparca_Tic_Empleado)
         as_FocoService.Add(Coment_Tic_Aparcados)
         as_FocoService.Add(Imprimir_Comprobante_Aparcar)
-        as_FocoService.Add(Impresora_Comprobante_Tic_Aparc, CapaUtil.zModTipos.TipoRes.ucegridActivoEn)
+        as_FocoService.Add(Impresora_Comprobante_Tic_Aparc, CapaUtil.zModTipos.TipoRes.Ninguna)
         as_FocoService.Add(Activar_Diseno_Barra)
         as_FocoService.Add(Referencia_TicAparcado)
         as_FocoService.Add(AlRecuperar_TicAparcado, , 1)
@@ -158,7 +158,7 @@ Partial Class TerminalSettingsForm2
 
         as_FocoService.Add(Perfil_Plus, , 0)
         ' Descuento uses the uceTextoNumerico1Col kind instead of the default kind.
-        as_FocoService.Add(Descuento, CapaUtil.zModTipos.TipoRes.uceTextoNumerico1Col)
+        as_FocoService.Add(Descuento, CapaUtil.zModTipos.TipoRes.Numerico9)
         as_FocoService.Add(Camarero_Defecto)
         as_FocoService.Add(MaxiPantalla_Defecto, , 0)
         as_FocoService.Add(Tipo_Precio_SDO, , 1)
@@ -211,7 +211,7 @@ Partial Class TerminalSettingsForm2
         as_FocoService.Add(Texto_Display_Linea_Final2)
         ' Tiempo_Display_Mensaje_Cortesia, Fondo_Espera_Tiempo_Activacion and
         ' Tiempo_Bloqueo_Automatico share the uceTiempo kind.
-        as_FocoService.Add(Tiempo_Display_Mensaje_Cortesia, CapaUtil.zModTipos.TipoRes.uceTiempo)
+        as_FocoService.Add(Tiempo_Display_Mensaje_Cortesia, CapaUtil.zModTipos.TipoRes.HoraMin)
         as_FocoService.Add(VisualizacionDisplayPeso)
         as_FocoService.Add(BorrarDisplayDespuesDeTicket)
         as_FocoService.Add(Cerrar_Sin_Imprimir)
@@ -219,9 +219,9 @@ Partial Class TerminalSettingsForm2
 
         ' The three cash-alert printer fields use the uceTextImpresora kind rather than a
         ' defaulted selector.
-        as_FocoService.Add(Imp_Aviso_Caja1, CapaUtil.zModTipos.TipoRes.uceTextImpresora)
-        as_FocoService.Add(Imp_Aviso_Caja2, CapaUtil.zModTipos.TipoRes.uceTextImpresora)
-        as_FocoService.Add(Imp_Aviso_Caja3, CapaUtil.zModTipos.TipoRes.uceTextImpresora)
+        as_FocoService.Add(Imp_Aviso_Caja1, CapaUtil.zModTipos.TipoRes.Ninguna)
+        as_FocoService.Add(Imp_Aviso_Caja2, CapaUtil.zModTipos.TipoRes.Ninguna)
+        as_FocoService.Add(Imp_Aviso_Caja3, CapaUtil.zModTipos.TipoRes.Ninguna)
         as_FocoService.Add(Apagar_Ordenador, , 1)
 
         as_FocoService.Add(CheckEditor2)
@@ -229,7 +229,7 @@ Partial Class TerminalSettingsForm2
 
         as_FocoService.Add(Activar_Fondo_Espera)
         as_FocoService.Add(Fondo_Espera_Salon_Imagen)
-        as_FocoService.Add(Fondo_Espera_Tiempo_Activacion, CapaUtil.zModTipos.TipoRes.uceTiempo)
+        as_FocoService.Add(Fondo_Espera_Tiempo_Activacion, CapaUtil.zModTipos.TipoRes.HoraMin)
         as_FocoService.Add(Fondo_Espera_Ruta_Imagen)
 
         as_FocoService.Add(Control_Empleados)
@@ -244,7 +244,7 @@ Partial Class TerminalSettingsForm2
 
         as_FocoService.Add(Texto_Emision_Comprobante)
         as_FocoService.Add(Tipo_Agrupacion, , 1)
-        as_FocoService.Add(Tiempo_Bloqueo_Automatico, CapaUtil.zModTipos.TipoRes.uceTiempo)
+        as_FocoService.Add(Tiempo_Bloqueo_Automatico, CapaUtil.zModTipos.TipoRes.HoraMin)
         ' The third argument is a String here rather than a number, so all four characters,
         ' including the leading zeros, are kept as text.
         as_FocoService.Add(Password_Bloqueo, , "0000")
@@ -267,20 +267,20 @@ Partial Class TerminalSettingsForm2
         as_FocoService.Add(Opcion_PuestaACero_Perchas, , 1)
         ' Opening hours come in start/end pairs per weekday, all of the uceHora kind. A day added
         ' or removed needs both of its lines.
-        as_FocoService.Add(Lunes_HoraInicial, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Lunes_horaFinal, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Martes_HoraInicial, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Martes_HoraFinal, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Miercoles_HoraInicial, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Miercoles_HoraFinal, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Jueves_HoraInicial, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Jueves_HoraFinal, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Viernes_HoraInicial, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Viernes_HoraFinal, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Sabado_HoraInicial, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Sabado_HoraFinal, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Domingo_HoraInicial, CapaUtil.zModTipos.TipoRes.uceHora)
-        as_FocoService.Add(Domingo_HoraFinal, CapaUtil.zModTipos.TipoRes.uceHora)
+        as_FocoService.Add(Lunes_HoraInicial, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Lunes_horaFinal, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Martes_HoraInicial, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Martes_HoraFinal, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Miercoles_HoraInicial, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Miercoles_HoraFinal, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Jueves_HoraInicial, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Jueves_HoraFinal, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Viernes_HoraInicial, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Viernes_HoraFinal, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Sabado_HoraInicial, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Sabado_HoraFinal, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Domingo_HoraInicial, CapaUtil.zModTipos.TipoRes.HoraMin)
+        as_FocoService.Add(Domingo_HoraFinal, CapaUtil.zModTipos.TipoRes.HoraMin)
 
 
         as_FocoService.Add(Salon_Defecto, , 1)
@@ -302,12 +302,12 @@ Partial Class TerminalSettingsForm2
         as_FocoService.Add(ServidorSQLCAT)
         as_FocoService.Add(ServidorSQLTAC)
         ' These two communication codes use ucegridActivoEn like the store and warehouse fields.
-        as_FocoService.Add(Codigo_Comunicaciones, CapaUtil.zModTipos.TipoRes.ucegridActivoEn)
-        as_FocoService.Add(Codigo_TerminalComunicaciones, CapaUtil.zModTipos.TipoRes.ucegridActivoEn)
+        as_FocoService.Add(Codigo_Comunicaciones, CapaUtil.zModTipos.TipoRes.Ninguna)
+        as_FocoService.Add(Codigo_TerminalComunicaciones, CapaUtil.zModTipos.TipoRes.Ninguna)
 
         as_FocoService.Add(VendingCierreOptionEditor, , 0)
         ' VendingCierreDateEditor is registered as a time (uceHora), not a date, despite its name.
-        as_FocoService.Add(VendingCierreDateEditor, CapaUtil.zModTipos.TipoRes.uceHora)
+        as_FocoService.Add(VendingCierreDateEditor, CapaUtil.zModTipos.TipoRes.HoraMin)
 
 
     End Sub

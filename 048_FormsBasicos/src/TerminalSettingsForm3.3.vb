@@ -18,7 +18,7 @@ Partial Public Class TerminalSettingsForm3
 
         ' Search restriction for the Turno grid cell. It looks the typed code up in Turnos.Codigo
         ' and copies Turnos.Descripcion into the row's Descripcion column.
-        Dim restriccionTurno As New zClsRestriccion(TipoRes.Busqueda)
+        Dim restriccionTurno As New zClsRestriccion(TipoRes.ColumnaBotonBusqueda)
         restriccionTurno.ColumnaBotonBusqueda = True
         restriccionTurno.SQL_Tabla = "Turnos"
         restriccionTurno.SQL_Columnas = "Codigo,Descripcion"
@@ -37,17 +37,17 @@ Partial Public Class TerminalSettingsForm3
         foco.Add(Terminal_Bloqueado, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(Motivo_Bloqueo, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(TerminalMasterCaja, TipoRes.Ninguna, Nothing, Nothing)
-        foco.Add(Codigo_Local, TipoRes.Obligatorio, Nothing, Nothing)
-        foco.Add(Almacen_Salida, TipoRes.Obligatorio, Nothing, Nothing)
-        foco.Add(Almacen_Salida_Comandas_Externas, TipoRes.Obligatorio, Nothing, Nothing)
-        foco.Add(Motivo_Regularizacion, TipoRes.Obligatorio, Nothing, Nothing)
+        foco.Add(Codigo_Local, TipoRes.SiempreValidar, Nothing, Nothing)
+        foco.Add(Almacen_Salida, TipoRes.SiempreValidar, Nothing, Nothing)
+        foco.Add(Almacen_Salida_Comandas_Externas, TipoRes.SiempreValidar, Nothing, Nothing)
+        foco.Add(Motivo_Regularizacion, TipoRes.SiempreValidar, Nothing, Nothing)
 
         foco.Add(Impresora_Cajon, TipoRes.Ninguna, 0, Nothing)
         foco.Add(Impresora_Informes, TipoRes.Ninguna, 0, Nothing)
         foco.Add(Impresora_Display, TipoRes.Ninguna, 0, Nothing)
 
         '01
-        foco.Add(Tiempo_Bloqueo_Automatico, TipoRes.Hora, Nothing, Nothing)
+        foco.Add(Tiempo_Bloqueo_Automatico, TipoRes.HoraMin, Nothing, Nothing)
         ' The default is a string so the four leading zeros are kept.
         foco.Add(Password_Bloqueo, TipoRes.Ninguna, "0000", Nothing)
         foco.Add(Opcion_AnularApuntesCaja, TipoRes.Ninguna, 1, Nothing)
@@ -55,12 +55,12 @@ Partial Public Class TerminalSettingsForm3
         foco.Add(TextEditor1, TipoRes.Ninguna, Nothing, Nothing)
         ' These fields are required and start at 0, so a new record already passes the required
         ' check.
-        foco.Add(TicketsNumeric, TipoRes.Obligatorio, 0, restriccionNumerica)
-        foco.Add(TicketsPrinterNumeric, TipoRes.Obligatorio, 0, restriccionNumerica)
-        foco.Add(ReceiptNumeric, TipoRes.Obligatorio, 0, restriccionNumerica)
+        foco.Add(TicketsNumeric, TipoRes.SiempreValidar, 0, restriccionNumerica)
+        foco.Add(TicketsPrinterNumeric, TipoRes.SiempreValidar, 0, restriccionNumerica)
+        foco.Add(ReceiptNumeric, TipoRes.SiempreValidar, 0, restriccionNumerica)
         foco.Add(TextEditor2, TipoRes.Ninguna, Nothing, Nothing)
-        foco.Add(PrintersTabNumeric, TipoRes.Obligatorio, 0, restriccionNumerica)
-        foco.Add(ImpAux_PresupuestosTpv, TipoRes.Obligatorio, 0, restriccionNumerica)
+        foco.Add(PrintersTabNumeric, TipoRes.SiempreValidar, 0, restriccionNumerica)
+        foco.Add(ImpAux_PresupuestosTpv, TipoRes.SiempreValidar, 0, restriccionNumerica)
         foco.Add(OpcionParaCerrarAlCobrar, TipoRes.Ninguna, 0, Nothing)
         foco.Add(AbrirCajonDespuesDeCerrar, TipoRes.Ninguna, Nothing, Nothing)
 
@@ -68,10 +68,10 @@ Partial Public Class TerminalSettingsForm3
         foco.AddGrid(ProductGrid, TipoRes.Grid, Nothing)
 
         ' columnas Grid
-        foco.AddGridR(ProductGrid, "Codigo", TipoRes.SoloLectura, Nothing, Nothing)
+        foco.AddGridR(ProductGrid, "Codigo", TipoRes.ColumnaNoEditable, Nothing, Nothing)
         ' Codigo and Linea are read-only. Turno is the only editable key, and it is validated
         ' through the Turnos lookup.
-        foco.AddGridR(ProductGrid, "Linea", TipoRes.SoloLectura, Nothing, Nothing)
+        foco.AddGridR(ProductGrid, "Linea", TipoRes.ColumnaNoEditable, Nothing, Nothing)
         foco.AddGridR(ProductGrid, "Turno", TipoRes.Ninguna, Nothing, restriccionTurno)
         ' Registered as Bloqueado. Its value is the description filled in by the Turno lookup.
         foco.AddGridR(ProductGrid, "Descripcion", TipoRes.Bloqueado, Nothing, Nothing)
@@ -82,7 +82,7 @@ Partial Public Class TerminalSettingsForm3
         foco.Add(Enviar_Recaudacion_PorEmail_AlCierre, TipoRes.Ninguna, Nothing, Nothing)
         ' This field is required even when sending by email is switched off. It starts at 0 so an
         ' untouched form still has a value.
-        foco.Add(Codigo_Config_Email, TipoRes.Obligatorio, 0, Nothing)
+        foco.Add(Codigo_Config_Email, TipoRes.SiempreValidar, 0, Nothing)
         foco.Add(Exportar_Datos_Cierre_Dia, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(Codigo_Plantilla_Export_Datos, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(Actualizar_Almacen_En_Cierre, TipoRes.Ninguna, Nothing, Nothing)
@@ -98,7 +98,7 @@ Partial Public Class TerminalSettingsForm3
         foco.Add(Imprimir_Comprobante_Aparcar, TipoRes.Ninguna, Nothing, Nothing)
         ' This field is required but has no default, so it must be filled in before the form
         ' passes validation.
-        foco.Add(Impresora_Comprobante_Tic_Aparc, TipoRes.Obligatorio, Nothing, Nothing)
+        foco.Add(Impresora_Comprobante_Tic_Aparc, TipoRes.SiempreValidar, Nothing, Nothing)
         foco.Add(Referencia_TicAparcado, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(Comentario_Repeticiones_TicFac, TipoRes.Ninguna, Nothing, Nothing)
 
@@ -154,7 +154,7 @@ Partial Public Class TerminalSettingsForm3
         foco.Add(Serie_Albaranes, TipoRes.Ninguna, Nothing, Nothing)
 
         ' 9-01
-        foco.Add(Impresora_DocumentosGestion, TipoRes.Obligatorio, 0, Nothing)
+        foco.Add(Impresora_DocumentosGestion, TipoRes.SiempreValidar, 0, Nothing)
         foco.Add(Imprimir_Ticket, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(Entrada_Deposito, TipoRes.Ninguna, Nothing, Nothing)
 
@@ -181,9 +181,9 @@ Partial Public Class TerminalSettingsForm3
         foco.Add(Cantidad_Sola, TipoRes.Ninguna, 1, Nothing)
 
         ' These three fields are validated as printers rather than as free values.
-        foco.Add(Imp_Aviso_Caja1, TipoRes.Impresora, Nothing, Nothing)
-        foco.Add(Imp_Aviso_Caja2, TipoRes.Impresora, Nothing, Nothing)
-        foco.Add(Imp_Aviso_Caja3, TipoRes.Impresora, Nothing, Nothing)
+        foco.Add(Imp_Aviso_Caja1, TipoRes.Ninguna, Nothing, Nothing)
+        foco.Add(Imp_Aviso_Caja2, TipoRes.Ninguna, Nothing, Nothing)
+        foco.Add(Imp_Aviso_Caja3, TipoRes.Ninguna, Nothing, Nothing)
 
         foco.Add(Texto_Display_Linea_Inicial1, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(Texto_Display_Linea_Inicial2, TipoRes.Ninguna, Nothing, Nothing)
@@ -193,7 +193,7 @@ Partial Public Class TerminalSettingsForm3
         foco.Add(Texto_Display_Linea_Final1, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(Texto_Display_Linea_Final2, TipoRes.Ninguna, Nothing, Nothing)
 
-        foco.Add(Tiempo_Display_Mensaje_Cortesia, TipoRes.Hora, Nothing, Nothing)
+        foco.Add(Tiempo_Display_Mensaje_Cortesia, TipoRes.HoraMin, Nothing, Nothing)
         foco.Add(VisualizacionDisplayPeso, TipoRes.Ninguna, Nothing, Nothing)
         foco.Add(BorrarDisplayDespuesDeTicket, TipoRes.Ninguna, Nothing, Nothing)
 
@@ -227,8 +227,8 @@ Partial Public Class TerminalSettingsForm3
 
         ' Both communications codes are required, whether or not any data-sending option above is
         ' enabled.
-        foco.Add(Codigo_Comunicaciones, TipoRes.Obligatorio, Nothing, Nothing)
-        foco.Add(Codigo_TerminalComunicaciones, TipoRes.Obligatorio, Nothing, Nothing)
+        foco.Add(Codigo_Comunicaciones, TipoRes.SiempreValidar, Nothing, Nothing)
+        foco.Add(Codigo_TerminalComunicaciones, TipoRes.SiempreValidar, Nothing, Nothing)
     End Sub
 
 End Class

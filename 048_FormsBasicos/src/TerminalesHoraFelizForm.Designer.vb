@@ -159,7 +159,7 @@ Partial Class TerminalesHoraFelizForm
         Me.MinuteDecreaseButton.BackColor = System.Drawing.Color.Transparent
         Me.MinuteDecreaseButton.ConHover = True
         Me.MinuteDecreaseButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MinuteDecreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.MinuteDecreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.MinuteDecreaseButton.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MinuteDecreaseButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.MinuteDecreaseButton.Image = Nothing
@@ -179,7 +179,7 @@ Partial Class TerminalesHoraFelizForm
         Me.HourIncreaseButton.BackColor = System.Drawing.Color.Transparent
         Me.HourIncreaseButton.ConHover = True
         Me.HourIncreaseButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HourIncreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.HourIncreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.HourIncreaseButton.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HourIncreaseButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.HourIncreaseButton.Image = Nothing
@@ -199,7 +199,7 @@ Partial Class TerminalesHoraFelizForm
         Me.MinuteIncreaseButton.BackColor = System.Drawing.Color.Transparent
         Me.MinuteIncreaseButton.ConHover = True
         Me.MinuteIncreaseButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.MinuteIncreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.MinuteIncreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.MinuteIncreaseButton.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.MinuteIncreaseButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaArriba
         Me.MinuteIncreaseButton.Image = Nothing
@@ -236,7 +236,7 @@ Partial Class TerminalesHoraFelizForm
         Me.HourDecreaseButton.BackColor = System.Drawing.Color.Transparent
         Me.HourDecreaseButton.ConHover = True
         Me.HourDecreaseButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.HourDecreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Degradado
+        Me.HourDecreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Naranja
         Me.HourDecreaseButton.Font = New System.Drawing.Font("Arial", 15.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.HourDecreaseButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaAbajo
         Me.HourDecreaseButton.Image = Nothing

@@ -92,7 +92,7 @@ Partial Class TouchKeyboardForm
         Me.DeleteButton.ConHover = True
         Me.DeleteButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.DeleteButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.DeleteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BotonNormal
+        Me.DeleteButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.DeleteButton.Image = Nothing
         Me.DeleteButton.Location = New System.Drawing.Point(178, 5)
         Me.DeleteButton.Name = "BotonBorrar"
@@ -108,7 +108,7 @@ Partial Class TouchKeyboardForm
         Me.LxButton.ConHover = True
         Me.LxButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.LxButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LxButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BotonNormal
+        Me.LxButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.LxButton.Image = Nothing
         Me.LxButton.Location = New System.Drawing.Point(685, 5)
         Me.LxButton.Name = "BotonLx"
@@ -125,7 +125,7 @@ Partial Class TouchKeyboardForm
         Me.ExitButton.ConHover = True
         Me.ExitButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ExitButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BotonNormal
+        Me.ExitButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.ExitButton.Image = Nothing
         Me.ExitButton.Location = New System.Drawing.Point(516, 5)
         Me.ExitButton.Name = "BotonSalir"
@@ -141,7 +141,7 @@ Partial Class TouchKeyboardForm
         Me.HelpButton.ConHover = True
         Me.HelpButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.HelpButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BotonNormal
+        Me.HelpButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.HelpButton.Image = Nothing
         Me.HelpButton.Location = New System.Drawing.Point(347, 5)
         Me.HelpButton.Name = "BotonAyuda"
@@ -157,7 +157,7 @@ Partial Class TouchKeyboardForm
         Me.WebButton.ConHover = True
         Me.WebButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.WebButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.WebButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.BotonNormal
+        Me.WebButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.WebButton.Image = Nothing
         Me.WebButton.Location = New System.Drawing.Point(9, 5)
         Me.WebButton.Name = "BotonWeb"

@@ -181,8 +181,8 @@ Partial Class TpvButtonBoardEditorForm
         Me.OriginButtonBoard.Columnas = 3
         Me.OriginButtonBoard.ConLogoChicote = False
         Me.OriginButtonBoard.EnabledTeclasTodas = True
-        Me.OriginButtonBoard.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Normal
-        Me.OriginButtonBoard.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.OriginButtonBoard.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.OriginButtonBoard.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.OriginButtonBoard.Location = New System.Drawing.Point(67, 2)
         Me.OriginButtonBoard.MargenHor = 5
         Me.OriginButtonBoard.MargenVer = 5
@@ -347,7 +347,7 @@ Partial Class TpvButtonBoardEditorForm
         Me.DeleteBoardButton.TabIndex = 35
         Me.DeleteBoardButton.Text = "Borrar"
         Me.DeleteBoardButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteBoardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Borrar
+        Me.DeleteBoardButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AddMacroKeyButton
         '
@@ -563,7 +563,7 @@ Partial Class TpvButtonBoardEditorForm
         Me.WidthDecreaseButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.WidthDecreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.WidthDecreaseButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.WidthDecreaseButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaIzquierda
+        Me.WidthDecreaseButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorIzquierda
         Me.WidthDecreaseButton.Image = Nothing
         Me.WidthDecreaseButton.Location = New System.Drawing.Point(7, 18)
         Me.WidthDecreaseButton.Name = "ZBotonMenosAncho"
@@ -594,7 +594,7 @@ Partial Class TpvButtonBoardEditorForm
         Me.WidthIncreaseButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.WidthIncreaseButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Claro
         Me.WidthIncreaseButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.WidthIncreaseButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.FlechaDerecha
+        Me.WidthIncreaseButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.CursorDerecha
         Me.WidthIncreaseButton.Image = Nothing
         Me.WidthIncreaseButton.Location = New System.Drawing.Point(153, 18)
         Me.WidthIncreaseButton.Name = "ZBotonMasAncho"
@@ -640,8 +640,8 @@ Partial Class TpvButtonBoardEditorForm
         Me.PropertiesButtonBoard.Columnas = 3
         Me.PropertiesButtonBoard.ConLogoChicote = False
         Me.PropertiesButtonBoard.EnabledTeclasTodas = True
-        Me.PropertiesButtonBoard.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Normal
-        Me.PropertiesButtonBoard.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.PropertiesButtonBoard.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.PropertiesButtonBoard.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.PropertiesButtonBoard.Location = New System.Drawing.Point(81, 142)
         Me.PropertiesButtonBoard.MargenHor = 5
         Me.PropertiesButtonBoard.MargenVer = 5
@@ -759,8 +759,8 @@ Partial Class TpvButtonBoardEditorForm
         Me.DestinationButtonBoard.Columnas = 3
         Me.DestinationButtonBoard.ConLogoChicote = False
         Me.DestinationButtonBoard.EnabledTeclasTodas = True
-        Me.DestinationButtonBoard.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Normal
-        Me.DestinationButtonBoard.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Rectangular
+        Me.DestinationButtonBoard.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.DestinationButtonBoard.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Cuadrada
         Me.DestinationButtonBoard.Location = New System.Drawing.Point(734, 2)
         Me.DestinationButtonBoard.MargenHor = 5
         Me.DestinationButtonBoard.MargenVer = 5

@@ -1155,7 +1155,7 @@ Partial Class TradeAccountForm
         Me.TotalPointsValue.TabIndex = 4
         Me.TotalPointsValue.TextAlign = System.Drawing.ContentAlignment.MiddleRight
         Me.TotalPointsValue.Value = Nothing
-        Me.TotalPointsValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.Seis
+        Me.TotalPointsValue.VerDecimales = CapaUtil.zFormatStr.TipoDecimales.PrecioParaTotal
         Me.TotalPointsValue.VerFechaLimite = New Date(CType(0, Long))
         '
         'LastMovementDateLabel
@@ -1230,7 +1230,7 @@ Partial Class TradeAccountForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VerifyFiscalDataButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 593)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Predeterminado
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(940, 25)
         Me.BottomToolStrip.TabIndex = 33
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -140,7 +140,7 @@ Partial Class UnitsEntryForm
         Me.CollapseAllButton.TabIndex = 76
         Me.CollapseAllButton.Text = "--"
         Me.CollapseAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CollapseAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DesplegarLista
+        Me.CollapseAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'ExpandAllButton
         '
@@ -158,7 +158,7 @@ Partial Class UnitsEntryForm
         Me.ExpandAllButton.TabIndex = 75
         Me.ExpandAllButton.Text = "++"
         Me.ExpandAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ExpandAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DesplegarLista
+        Me.ExpandAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'DeleteUnitsButton
         '
@@ -176,7 +176,7 @@ Partial Class UnitsEntryForm
         Me.DeleteUnitsButton.TabIndex = 73
         Me.DeleteUnitsButton.Text = "BORRAR UNIDADES"
         Me.DeleteUnitsButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.DeleteUnitsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.DesplegarLista
+        Me.DeleteUnitsButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.FlechaAbajo
         '
         'EntryTypeLabel
         '
@@ -220,7 +220,7 @@ Partial Class UnitsEntryForm
         Me.CancelButton.ConHover = True
         Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.CancelButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ignorar
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Cancelar
         Me.CancelButton.Image = Nothing
         Me.CancelButton.Location = New System.Drawing.Point(516, 17)
         Me.CancelButton.Name = "btnCancel"
@@ -229,7 +229,7 @@ Partial Class UnitsEntryForm
         Me.CancelButton.TabIndex = 1
         Me.CancelButton.Text = "CANCELAR"
         Me.CancelButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar_Cerrar
+        Me.CancelButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Cancelar
         '
         'AcceptButton
         '

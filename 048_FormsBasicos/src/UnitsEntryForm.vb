@@ -128,9 +128,9 @@ Public Class UnitsEntryForm
         '----- Crea su zClsFoco -----
         Dim ResColumnasEntrada As zClsRestriccion
         If Not _AceptarSoloPositivo Then
-            ResColumnasEntrada = New zClsRestriccion(zModTipos.TipoRes.Tyc_GrabarColumnasP_Lin1_Descripcion_PLU_SF)
+            ResColumnasEntrada = New zClsRestriccion(zModTipos.TipoRes.Ninguna)
         Else
-            ResColumnasEntrada = New zClsRestriccion(zModTipos.TipoRes.Tyc_GrabarColumnasPSalida)
+            ResColumnasEntrada = New zClsRestriccion(zModTipos.TipoRes.Ninguna)
         End If
         ResColumnasEntrada.GridPermitirBorrarLineas = False
         ResColumnasEntrada.GridPermitirNuevasLineas = False
@@ -144,11 +144,11 @@ Public Class UnitsEntryForm
         ResUds_Importe.ValorPorDefecto = DBNull.Value
         ResUds_Importe.SoloPositivo = _AceptarSoloPositivo
 
-        Foco.AddGrid(UnitsGrid, zModTipos.TipoRes.Tyc_GrabarColumnasP_Lin1_Descripcion_PLU_SF, ResColumnasEntrada)
-        Foco.AddGridR(UnitsGrid, "D2", zModTipos.TipoRes.Nada, Nothing, Nothing)
+        Foco.AddGrid(UnitsGrid, zModTipos.TipoRes.GridEditable, ResColumnasEntrada)
+        Foco.AddGridR(UnitsGrid, "D2", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
         If Ncolumnas >= 2 Then
-            Foco.AddGridR(UnitsGrid, "NomD2", zModTipos.TipoRes.Tyc_NombreColumnasPEntrada, Nothing, Nothing)
+            Foco.AddGridR(UnitsGrid, "NomD2", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
         End If
 
         Dim BuscaUnaHoja As Boolean = False
@@ -165,7 +165,7 @@ Public Class UnitsEntryForm
             Dim Linea2 As CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow
             For Each Fila As System.Data.DataRow In Filas7
                 Linea2 = CType(Fila, CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow)
-                Foco.AddGridR(UnitsGrid, Linea2.IdLinea.ToString, zModTipos.TipoRes.Sistema, Nothing, ResUds_Importe)
+                Foco.AddGridR(UnitsGrid, Linea2.IdLinea.ToString, zModTipos.TipoRes.Ninguna, Nothing, ResUds_Importe)
             Next
         End If
 
@@ -177,26 +177,26 @@ Public Class UnitsEntryForm
             Dim Linea2 As CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow
             For Each Fila As System.Data.DataRow In Filas7
                 Linea2 = CType(Fila, CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow)
-                Foco.AddGridR(UnitsGrid, Linea2.IdLinea.ToString, zModTipos.TipoRes.Tyc_NombreColumnasPEntrada, Nothing, Nothing)
+                Foco.AddGridR(UnitsGrid, Linea2.IdLinea.ToString, zModTipos.TipoRes.Ninguna, Nothing, Nothing)
             Next
             'Luego los últimos
 
-            Foco.AddGridR(1, UnitsGrid, "D2", zModTipos.TipoRes.Nada, Nothing, Nothing)
-            Foco.AddGridR(1, UnitsGrid, "D3", zModTipos.TipoRes.Nada, Nothing, Nothing)
-            Foco.AddGridR(1, UnitsGrid, "NomD3", zModTipos.TipoRes.Tyc_NombreColumnasPEntrada, Nothing, Nothing)
+            Foco.AddGridR(1, UnitsGrid, "D2", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+            Foco.AddGridR(1, UnitsGrid, "D3", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
+            Foco.AddGridR(1, UnitsGrid, "NomD3", zModTipos.TipoRes.Ninguna, Nothing, Nothing)
 
             Dim Filas7b() As System.Data.DataRow = Articulo.Lin(7).Select("NumD=1", "Posicion_Visual")
             Dim Linea2b As CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow
             For Each Fila As System.Data.DataRow In Filas7b
                 Linea2b = CType(Fila, CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow)
-                Foco.AddGridR(1, UnitsGrid, Linea2b.IdLinea.ToString, zModTipos.TipoRes.Sistema, Nothing, ResUds_Importe)
+                Foco.AddGridR(1, UnitsGrid, Linea2b.IdLinea.ToString, zModTipos.TipoRes.Ninguna, Nothing, ResUds_Importe)
             Next
         End If
 
         ' This runs only after every column of both bands has been added to Foco.
         Foco.AsignarFiltrosEdicion(Me, Nothing, Nothing)
 
-        Foco.AsignarModoEdicion(zModTipos.TipoModoMto.Mto, True)
+        Foco.AsignarModoEdicion(zModTipos.TipoModoMto.Edicion, True)
         UnitsGrid.DisplayLayout.Appearance.BackColor = Color.Tan
         UnitsGrid.DisplayLayout.Override.HeaderAppearance.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         UnitsGrid.DisplayLayout.Override.HeaderAppearance.BackColor2 = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))

@@ -320,7 +320,7 @@ Partial Class VirtualWarehouseForm
         Me.ClearAllButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearAllButton.ConHover = True
         Me.ClearAllButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonNaranjaFoxitV2_Transparente
+        Me.ClearAllButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.ClearAllButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearAllButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ClearAllButton.Image = Nothing
@@ -331,7 +331,7 @@ Partial Class VirtualWarehouseForm
         Me.ClearAllButton.TabIndex = 416
         Me.ClearAllButton.Text = "Todo"
         Me.ClearAllButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NuevoFitxa
+        Me.ClearAllButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'ClearLineButton
         '
@@ -339,7 +339,7 @@ Partial Class VirtualWarehouseForm
         Me.ClearLineButton.BackColor = System.Drawing.Color.Transparent
         Me.ClearLineButton.ConHover = True
         Me.ClearLineButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonNaranjaFoxitV2_Transparente
+        Me.ClearLineButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.ClearLineButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ClearLineButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ClearLineButton.Image = Nothing
@@ -350,7 +350,7 @@ Partial Class VirtualWarehouseForm
         Me.ClearLineButton.TabIndex = 415
         Me.ClearLineButton.Text = "Línea"
         Me.ClearLineButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.ClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.NuevoFitxa
+        Me.ClearLineButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'VariablesButton
         '
@@ -358,9 +358,9 @@ Partial Class VirtualWarehouseForm
         Me.VariablesButton.BackColor = System.Drawing.Color.Transparent
         Me.VariablesButton.ConHover = True
         Me.VariablesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.VariablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonNaranjaFoxitV2_Transparente
+        Me.VariablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.VariablesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VariablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.recuperar
+        Me.VariablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.VariablesButton.Image = Nothing
         Me.VariablesButton.Location = New System.Drawing.Point(787, 20)
         Me.VariablesButton.Name = "zbtn_ivariables"
@@ -369,7 +369,7 @@ Partial Class VirtualWarehouseForm
         Me.VariablesButton.TabIndex = 414
         Me.VariablesButton.Text = Nothing
         Me.VariablesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.VariablesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.variables_recuperar
+        Me.VariablesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'UpVariablesButton
         '
@@ -377,9 +377,9 @@ Partial Class VirtualWarehouseForm
         Me.UpVariablesButton.BackColor = System.Drawing.Color.Transparent
         Me.UpVariablesButton.ConHover = True
         Me.UpVariablesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.UpVariablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonNaranjaFoxitV2_Transparente
+        Me.UpVariablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.UpVariablesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.UpVariablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.uvariables_nuevo
+        Me.UpVariablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.UpVariablesButton.Image = Nothing
         Me.UpVariablesButton.Location = New System.Drawing.Point(787, 215)
         Me.UpVariablesButton.Name = "zbtn_uvariables"
@@ -388,7 +388,7 @@ Partial Class VirtualWarehouseForm
         Me.UpVariablesButton.TabIndex = 413
         Me.UpVariablesButton.Text = Nothing
         Me.UpVariablesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.UpVariablesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.uvariables_nuevo
+        Me.UpVariablesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'SaveVariablesButton
         '
@@ -396,9 +396,9 @@ Partial Class VirtualWarehouseForm
         Me.SaveVariablesButton.BackColor = System.Drawing.Color.Transparent
         Me.SaveVariablesButton.ConHover = True
         Me.SaveVariablesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.SaveVariablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonNaranjaFoxitV2_Transparente
+        Me.SaveVariablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.SaveVariablesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.SaveVariablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.subir_info
+        Me.SaveVariablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.SinIcono
         Me.SaveVariablesButton.Image = Nothing
         Me.SaveVariablesButton.Location = New System.Drawing.Point(787, 181)
         Me.SaveVariablesButton.Name = "zbtn_svariables"
@@ -407,7 +407,7 @@ Partial Class VirtualWarehouseForm
         Me.SaveVariablesButton.TabIndex = 412
         Me.SaveVariablesButton.Text = Nothing
         Me.SaveVariablesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.SaveVariablesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.variables_fitxa
+        Me.SaveVariablesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'AddVariablesButton
         '
@@ -415,9 +415,9 @@ Partial Class VirtualWarehouseForm
         Me.AddVariablesButton.BackColor = System.Drawing.Color.Transparent
         Me.AddVariablesButton.ConHover = True
         Me.AddVariablesButton.DialogResult = System.Windows.Forms.DialogResult.None
-        Me.AddVariablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.BotonNaranjaFoxitV2_Transparente
+        Me.AddVariablesButton.EstiloVisual = CapaRecursos.BotonNaranja.TipoEstiloVisual.Transparente
         Me.AddVariablesButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.AddVariablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Add
+        Me.AddVariablesButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Anadir
         Me.AddVariablesButton.Image = Nothing
         Me.AddVariablesButton.Location = New System.Drawing.Point(787, 55)
         Me.AddVariablesButton.Name = "zbtn_avariables"
@@ -426,7 +426,7 @@ Partial Class VirtualWarehouseForm
         Me.AddVariablesButton.TabIndex = 411
         Me.AddVariablesButton.Text = Nothing
         Me.AddVariablesButton.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
-        Me.AddVariablesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Add
+        Me.AddVariablesButton.VerBotonComo = CapaUtil.TellaNoBotonSinFoco.TipoBoton.Normal
         '
         'TabControl
         '
@@ -512,7 +512,7 @@ Partial Class VirtualWarehouseForm
         Me.DepartmentPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentPluContainer.Text = "ZContenedorPLUs1"
         Me.DepartmentPluContainer.TipoVisualizacion = ImageSelector.enumTipoVisualizacion.SoloImagenSoloTextoImagen
-        Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguna
+        Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'CalculatorKeypad
         '
@@ -530,10 +530,10 @@ Partial Class VirtualWarehouseForm
         Me.CalculatorKeypad.ColorBaseRestyling = System.Drawing.Color.Empty
         Me.CalculatorKeypad.ColorTexto = System.Drawing.Color.Empty
         Me.CalculatorKeypad.EnabledTeclas = True
-        Me.CalculatorKeypad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Metalico
-        Me.CalculatorKeypad.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.BOTONES_RESTYLING
+        Me.CalculatorKeypad.EstiloTeclas = CapaUtil.zModTiposTPV.EstilosTecla.Texto
+        Me.CalculatorKeypad.EstiloVisual = CapaUtil.zCalculadora.TipoEstiloVisual.Completo
         Me.CalculatorKeypad.ForeColorPantalla = System.Drawing.Color.White
-        Me.CalculatorKeypad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda_pequeña
+        Me.CalculatorKeypad.FormasTeclas = CapaUtil.zModTiposTPV.FormasTecla.Redonda
         Me.CalculatorKeypad.LabCal = ""
         Me.CalculatorKeypad.Location = New System.Drawing.Point(633, 8)
         Me.CalculatorKeypad.MargenDer = 3
@@ -582,7 +582,7 @@ Partial Class VirtualWarehouseForm
         Me.PluContainerPanel.TamanyoBordePLUs = 1
         Me.PluContainerPanel.Text = "ZContenedorPLUs1"
         Me.PluContainerPanel.TipoVisualizacion = ImageSelector.enumTipoVisualizacion.SoloImagenSoloTextoImagen
-        Me.PluContainerPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Ninguna
+        Me.PluContainerPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'FormAlmacenes_Virtuales
         '
