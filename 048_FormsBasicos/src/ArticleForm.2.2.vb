@@ -482,10 +482,10 @@ Partial Public Class ArticleForm
         T.Add(Numero_Prendas, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
         T.Add(Num_Impresiones_Guardarropa, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
         T.Add(Codigo_ConfigGuardarropa, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
-        ' Both offer dates receive the same SqlHelper.FechaMinima() value as their third argument.
+        ' Both offer dates receive the same zSQL.FechaMinima() value as their third argument.
         ' They are the only Fecha fields on the form.
-        T.Add(Fecha_Inicial_Oferta, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.SqlHelper.FechaMinima(), Nothing)
-        T.Add(Fecha_Final_Oferta, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.SqlHelper.FechaMinima(), Nothing)
+        T.Add(Fecha_Inicial_Oferta, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
+        T.Add(Fecha_Final_Oferta, CapaUtil.zModTipos.TipoRes.FechaCorta, CapaUtil.zSQL.FechaMinima(), Nothing)
         T.Add(Prefijo_Texto_Oferta, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
         T.Add(Tipo_Oferta_Activa, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
         T.Add(Oferta1_Precio, CapaUtil.zModTipos.TipoRes.Precio, Nothing, Nothing)

@@ -37,7 +37,7 @@ Partial Class ArticleOffersForm
     Friend WithEvents LblColor_Fondo As System.Windows.Forms.Label
     Friend WithEvents Color_Fondo As CapaUtil.TellaNoEditorColor
     Friend WithEvents ButtonColor As CapaUtil.TellaNoBotonClick
-    Friend WithEvents PluEditor As CapaUtil.ImageSelector
+    Friend WithEvents PluEditor As CapaUtil.zPLU
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Cod_Perfil_Comentario As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents BtnBuscarPerfil As CapaUtil.TellaNoBotonBuscador

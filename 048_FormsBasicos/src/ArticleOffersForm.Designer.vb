@@ -40,7 +40,7 @@ Partial Class ArticleOffersForm
     Friend WithEvents _backColorLabel As System.Windows.Forms.Label
     Friend WithEvents _backColorEditor As CapaUtil.TellaNoEditorColor
     Friend WithEvents _clickButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _pluSelector As CapaUtil.ImageSelector
+    Friend WithEvents _pluSelector As CapaUtil.zPLU
     Friend WithEvents _profileGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _commentProfileCodeEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _profileSearchButton As CapaUtil.TellaNoBotonBuscador

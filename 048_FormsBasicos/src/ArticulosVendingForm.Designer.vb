@@ -47,7 +47,7 @@ Partial Class ArticulosVendingForm
         Me.Descripcion_Ampliada = New CapaUtil.TellaNoEditorTexto
         Me.LblDescripcion = New System.Windows.Forms.Label
         Me.Label1 = New System.Windows.Forms.Label
-        Me.Ruta_Grafico_Vending_GrandezPLU = New CapaUtil.ImageSelector
+        Me.Ruta_Grafico_Vending_GrandezPLU = New CapaUtil.zPLU
         Me.Ruta_Grafico_Vending_Grande = New CapaUtil.TellaNoEditorTexto
         Me.Panel1 = New System.Windows.Forms.Panel
         Me.Articulo = New CapaUtil.TellaNoEditorNumerico
@@ -452,7 +452,7 @@ Partial Class ArticulosVendingForm
         Me.Ruta_Grafico_Vending_GrandezPLU.TabStop = False
         Me.Ruta_Grafico_Vending_GrandezPLU.TamanyoBorde = 1
         Me.Ruta_Grafico_Vending_GrandezPLU.Text = "ZPLU1"
-        Me.Ruta_Grafico_Vending_GrandezPLU.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.PLU
+        Me.Ruta_Grafico_Vending_GrandezPLU.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'Ruta_Grafico_Vending_Grande
         '
@@ -674,7 +674,7 @@ Partial Class ArticulosVendingForm
     Friend WithEvents Color_Fondo_Vending As CapaUtil.TellaNoEditorColor
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents Ruta_Grafico_Vending_GrandezPLU As CapaUtil.ImageSelector
+    Friend WithEvents Ruta_Grafico_Vending_GrandezPLU As CapaUtil.zPLU
     Friend WithEvents Ruta_Grafico_Vending_Grande As CapaUtil.TellaNoEditorTexto
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Descripcion_Ampliada As CapaUtil.TellaNoEditorTexto

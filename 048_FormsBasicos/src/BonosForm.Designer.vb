@@ -170,7 +170,7 @@ Partial Class BonosForm
         Me.ToolBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeleteButton})
         Me.ToolBar.Location = New System.Drawing.Point(0, 522)
         Me.ToolBar.Name = "ToolStrip1"
-        Me.ToolBar.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Base
+        Me.ToolBar.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ToolBar.Size = New System.Drawing.Size(734, 25)
         Me.ToolBar.TabIndex = 33
         Me.ToolBar.Text = "ToolStrip1"

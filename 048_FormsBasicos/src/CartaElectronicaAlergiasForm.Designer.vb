@@ -45,7 +45,7 @@ Partial Class CartaElectronicaAlergiasForm
         Me.Descripcion_Idioma1 = New CapaUtil.TellaNoEditorTexto
         Me.UltraTabPageControl2 = New Infragistics.Win.UltraWinTabControl.UltraTabPageControl
         Me.IconSearchButton = New CapaUtil.TellaNoBotonBuscador
-        Me.Ruta_Icono = New CapaUtil.ImageSelector
+        Me.Ruta_Icono = New CapaUtil.zPLU
         Me.DescriptionLabel = New CapaUtil.TellaNoLabelAsociado
         Me.Label5 = New System.Windows.Forms.Label
         Me.DescriptionLinkedEditor = New CapaUtil.TellaNoEditorTexto
@@ -256,7 +256,7 @@ Partial Class CartaElectronicaAlergiasForm
         Me.Ruta_Icono.TabIndex = 0
         Me.Ruta_Icono.TabStop = False
         Me.Ruta_Icono.TamanyoBorde = 1
-        Me.Ruta_Icono.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Texto
+        Me.Ruta_Icono.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.LetraYColor
         '
         'DescriptionLabel
         '
@@ -520,7 +520,7 @@ Partial Class CartaElectronicaAlergiasForm
     Friend WithEvents DescriptionLinkedEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents DescriptionLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Friend WithEvents Ruta_Icono As CapaUtil.ImageSelector
+    Friend WithEvents Ruta_Icono As CapaUtil.zPLU
     Friend WithEvents IconSearchButton As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents IconClearButton As CapaUtil.TellaNoBotonBuscador
 End Class

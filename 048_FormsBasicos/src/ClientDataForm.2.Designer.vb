@@ -1958,7 +1958,7 @@ Partial Public Class ClientDataForm
         Me.MainToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PrintButton, Me.SearchButton, Me.RefreshButton})
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 587)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.NaranjaClaro
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(960, 25)
         Me.MainToolStrip.TabIndex = 35
         Me.MainToolStrip.Text = "ToolStrip1"

@@ -1999,7 +1999,7 @@ Partial Class ClientEditForm
         Me.ToolBar.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolBarButton, Me.SaveToolButton, Me.DeleteToolButton})
         Me.ToolBar.Location = New System.Drawing.Point(0, 594)
         Me.ToolBar.Name = "ToolStrip1"
-        Me.ToolBar.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Blanco
+        Me.ToolBar.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ToolBar.Size = New System.Drawing.Size(911, 25)
         Me.ToolBar.TabIndex = 34
         Me.ToolBar.Text = "ToolStrip1"

@@ -38,7 +38,7 @@ Partial Public Class ComentariosForm
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.ImagenBuscar = New System.Windows.Forms.Button
         Me.GroupMaintenanceButton = New CapaUtil.TellaNoBotonMto
-        Me.ProductCard = New CapaUtil.ImageSelector
+        Me.ProductCard = New CapaUtil.zPLU
         Me.ComentariosSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.ComentariosDataSet = New CapaDatos.DsComentarios
         Me.Label1 = New System.Windows.Forms.Label
@@ -210,7 +210,7 @@ Partial Public Class ComentariosForm
         Me.ProductCard.TabIndex = 0
         Me.ProductCard.TabStop = False
         Me.ProductCard.TamanyoBorde = 1
-        Me.ProductCard.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.ImagenSinNombre
+        Me.ProductCard.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.Grafico
         '
         'ComentariosSource
         '
@@ -731,7 +731,7 @@ Partial Public Class ComentariosForm
     Friend WithEvents GeneralDataPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents GroupMaintenanceButton As CapaUtil.TellaNoBotonMto
-    Friend WithEvents ProductCard As CapaUtil.ImageSelector
+    Friend WithEvents ProductCard As CapaUtil.zPLU
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents GroupLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents GroupSearchButton As CapaUtil.TellaNoBotonBuscador

@@ -397,7 +397,7 @@ Partial Class ConfigLapsopayForm
         Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BtnCertificado})
         Me.ToolStrip1.Location = New System.Drawing.Point(0, 485)
         Me.ToolStrip1.Name = "ToolStrip1"
-        Me.ToolStrip1.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Niguna
+        Me.ToolStrip1.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ToolStrip1.Size = New System.Drawing.Size(738, 25)
         Me.ToolStrip1.TabIndex = 68
         Me.ToolStrip1.Text = "ToolStrip1"

@@ -26,10 +26,10 @@ Partial Class ConfigurationForm
     Friend WithEvents BuscarBanderaIdioma2 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents BuscarBanderaIdioma3 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents BuscarBanderaIdioma4 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents ArticuloPlu1 As CapaUtil.ImageSelector
-    Friend WithEvents ArticuloPlu2 As CapaUtil.ImageSelector
-    Friend WithEvents ArticuloPlu3 As CapaUtil.ImageSelector
-    Friend WithEvents ArticuloPlu4 As CapaUtil.ImageSelector
+    Friend WithEvents ArticuloPlu1 As CapaUtil.zPLU
+    Friend WithEvents ArticuloPlu2 As CapaUtil.zPLU
+    Friend WithEvents ArticuloPlu3 As CapaUtil.zPLU
+    Friend WithEvents ArticuloPlu4 As CapaUtil.zPLU
     Friend WithEvents EtiquetaIdioma4 As System.Windows.Forms.Label
     Friend WithEvents Descripcion_Idioma4Label As System.Windows.Forms.Label
     Friend WithEvents EtiquetaIdioma3 As System.Windows.Forms.Label

@@ -400,14 +400,14 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _searchButton9 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _searchButton10 As CapaUtil.TellaNoBotonBuscador
     ''' <summary>
-    ''' ImageSelector is written without a namespace, unlike the CapaUtil-qualified types here. It
+    ''' CapaUtil.zPLU is written without a namespace, unlike the CapaUtil-qualified types here. It
     ''' resolves through the Imports CapaUtil line or the project's own namespace. Removing that
     ''' import or moving the type stops these four lines from compiling.
     ''' </summary>
-    Friend WithEvents _priceLookupOne As ImageSelector
-    Friend WithEvents _priceLookupTwo As ImageSelector
-    Friend WithEvents _priceLookupThree As ImageSelector
-    Friend WithEvents _priceLookupFour As ImageSelector
+    Friend WithEvents _priceLookupOne As CapaUtil.zPLU
+    Friend WithEvents _priceLookupTwo As CapaUtil.zPLU
+    Friend WithEvents _priceLookupThree As CapaUtil.zPLU
+    Friend WithEvents _priceLookupFour As CapaUtil.zPLU
     Friend WithEvents _languageFourDescriptionLabel As System.Windows.Forms.Label
     Friend WithEvents _languageThreeDescriptionLabel As System.Windows.Forms.Label
     Friend WithEvents _languageTwoDescriptionLabel As System.Windows.Forms.Label

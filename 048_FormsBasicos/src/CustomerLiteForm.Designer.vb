@@ -772,7 +772,7 @@ Partial Class CustomerLiteForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.VerifyDataButton, Me.RecalculateAmountsButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 535)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Predeterminado
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(969, 25)
         Me.BottomToolStrip.TabIndex = 34
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -963,7 +963,7 @@ Partial Class FastFoodsForm
         Me.DepartmentsPluContainer.TabStop = False
         Me.DepartmentsPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentsPluContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Rectangulo
+        Me.DepartmentsPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartmentsPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'zcont_plus
@@ -992,7 +992,7 @@ Partial Class FastFoodsForm
         Me.PlusContainer.TabStop = False
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
-        Me.PlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Rectangulo
+        Me.PlusContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'btn_departamentos

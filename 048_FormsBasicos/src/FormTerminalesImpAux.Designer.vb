@@ -1147,7 +1147,7 @@ Partial Class FormTerminalesImpAux
         Me.ActionToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CancelConfigButton, Me.SaveToolButton})
         Me.ActionToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.ActionToolStrip.Name = "ToolStrip1"
-        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Naranja
+        Me.ActionToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.ActionToolStrip.Size = New System.Drawing.Size(827, 25)
         Me.ActionToolStrip.TabIndex = 35
         Me.ActionToolStrip.Text = "ToolStrip1"

@@ -803,7 +803,7 @@ Partial Class FormasDePagoForm
         Me.BottomToolStrip.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 492)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.MarronBDP
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(724, 25)
         Me.BottomToolStrip.TabIndex = 34
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -42,7 +42,7 @@ Partial Class GraphicArticleProfileForm
         Me.Panel1 = New System.Windows.Forms.Panel()
         Me.GetTemplateButton = New CapaUtil.TellaNoBotonSinFoco()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
-        Me.TemplatePreview = New CapaUtil.ImageSelector()
+        Me.TemplatePreview = New CapaUtil.zPLU()
         Me.ProfilePanel = New System.Windows.Forms.Panel()
         Me.ProfileCodeLabel = New System.Windows.Forms.Label()
         Me.ProfileDescriptionLabel = New System.Windows.Forms.Label()
@@ -50,7 +50,7 @@ Partial Class GraphicArticleProfileForm
         Me.HelpButton = New CapaUtil.TellaNoBotonSinFoco()
         Me.LoadSaveButton = New CapaUtil.TellaNoBotonSinFoco()
         Me.CurrentPluPanel = New System.Windows.Forms.Panel()
-        Me.CurrentPlu = New CapaUtil.ImageSelector()
+        Me.CurrentPlu = New CapaUtil.zPLU()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.SelectionPanel = New System.Windows.Forms.Panel()
         Me.AutoPositionButton = New CapaUtil.TellaNoBotonSinFoco()
@@ -355,7 +355,7 @@ Partial Class GraphicArticleProfileForm
         Me.TemplatePreview.TextoLinea1 = "Desc1"
         Me.TemplatePreview.TextoLinea2 = "Desc2"
         Me.TemplatePreview.TextoLinea3 = "Desc3"
-        Me.TemplatePreview.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Normal
+        Me.TemplatePreview.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'ProfilePanel
         '
@@ -470,7 +470,7 @@ Partial Class GraphicArticleProfileForm
         Me.CurrentPlu.TabIndex = 0
         Me.CurrentPlu.TabStop = False
         Me.CurrentPlu.TamanyoBorde = 1
-        Me.CurrentPlu.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Normal
+        Me.CurrentPlu.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'Label2
         '
@@ -608,7 +608,7 @@ Partial Class GraphicArticleProfileForm
         Me.MainPluContainer.TabStop = False
         Me.MainPluContainer.TamanyoBordePLUs = 1
         Me.MainPluContainer.Text = "ZContenedorPLUs1"
-        Me.MainPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Normal
+        Me.MainPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.MainPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'Departamentos
@@ -639,7 +639,7 @@ Partial Class GraphicArticleProfileForm
         Me.Departamentos.TabStop = False
         Me.Departamentos.TamanyoBordePLUs = 1
         Me.Departamentos.Text = "ZContenedorPLUs1"
-        Me.Departamentos.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Normal
+        Me.Departamentos.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.Departamentos.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'InsertionPluContainer
@@ -671,7 +671,7 @@ Partial Class GraphicArticleProfileForm
         Me.InsertionPluContainer.TabStop = False
         Me.InsertionPluContainer.TamanyoBordePLUs = 1
         Me.InsertionPluContainer.Text = "ZContenedorPLUs1"
-        Me.InsertionPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Normal
+        Me.InsertionPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.InsertionPluContainer.Visible = False
         Me.InsertionPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
@@ -724,7 +724,7 @@ Partial Class GraphicArticleProfileForm
     Friend WithEvents TextColorButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents InsertItemsButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents DeleteItemsButton As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents TemplatePreview As CapaUtil.ImageSelector
+    Friend WithEvents TemplatePreview As CapaUtil.zPLU
     Friend WithEvents ApplyTemplateButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents MainPluContainer As CapaUtil.zContenedorPLUs
     Friend WithEvents Departamentos As CapaUtil.zContenedorPLUs
@@ -741,7 +741,7 @@ Partial Class GraphicArticleProfileForm
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
     Friend WithEvents InsertionPluContainer As CapaUtil.zContenedorPLUs
     Friend WithEvents CurrentPluPanel As System.Windows.Forms.Panel
-    Friend WithEvents CurrentPlu As CapaUtil.ImageSelector
+    Friend WithEvents CurrentPlu As CapaUtil.zPLU
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents SelectionPanel As System.Windows.Forms.Panel
     Friend WithEvents AutoPositionButton As CapaUtil.TellaNoBotonSinFoco

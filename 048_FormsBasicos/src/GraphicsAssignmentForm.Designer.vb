@@ -73,8 +73,8 @@ Partial Class GraphicsAssignmentForm
         Me.AssignPluButton = New CapaUtil.TellaNoBotonClick()
         Me.Label3 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
-        Me.CurrentPlu = New CapaUtil.ImageSelector()
-        Me.NewPlu = New CapaUtil.ImageSelector()
+        Me.CurrentPlu = New CapaUtil.zPLU()
+        Me.NewPlu = New CapaUtil.zPLU()
         Me.Label5 = New System.Windows.Forms.Label()
         Me.DeptDataSet = New CapaDatos.DsAMG()
         Me.DeptBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -619,7 +619,7 @@ Partial Class GraphicsAssignmentForm
         Me.CurrentPlu.TabStop = False
         Me.CurrentPlu.TamanyoBorde = 1
         Me.CurrentPlu.Text = "ZPLU2"
-        Me.CurrentPlu.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.solo_imagen
+        Me.CurrentPlu.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.Grafico
         '
         'NewPlu
         '
@@ -645,7 +645,7 @@ Partial Class GraphicsAssignmentForm
         Me.NewPlu.TabIndex = 0
         Me.NewPlu.TabStop = False
         Me.NewPlu.TamanyoBorde = 1
-        Me.NewPlu.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.solo_imagen
+        Me.NewPlu.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.Grafico
         '
         'Label5
         '
@@ -728,8 +728,8 @@ Partial Class GraphicsAssignmentForm
     Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
-    Friend WithEvents CurrentPlu As CapaUtil.ImageSelector
-    Friend WithEvents NewPlu As CapaUtil.ImageSelector
+    Friend WithEvents CurrentPlu As CapaUtil.zPLU
+    Friend WithEvents NewPlu As CapaUtil.zPLU
     Friend WithEvents LoadButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents AssignPluButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents Label5 As System.Windows.Forms.Label

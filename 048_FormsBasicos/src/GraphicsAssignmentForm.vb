@@ -3,7 +3,7 @@ Imports Infragistics.Win.UltraWinEditors
 Imports Infragistics.Win.UltraWinGrid
 Imports Infragistics.Win.UltraWinTabControl
 Imports CapaUtil
-Imports CapaUtil.ImageSelector
+Imports CapaUtil.zPLU
 
 Partial Public Class GraphicsAssignmentForm
     Inherits FormBaseVisualConPie

@@ -32,7 +32,7 @@ Partial Class GroupCommentsForm
     Friend WithEvents LblRuta_Imagen As Label
     Friend WithEvents Ruta_Imagen As CapaUtil.TellaNoEditorTexto
     Friend WithEvents Label1 As Label
-    Friend WithEvents ItemPreview As CapaUtil.ImageSelector
+    Friend WithEvents ItemPreview As CapaUtil.zPLU
     Friend WithEvents ImagenBuscar As Button
     Friend WithEvents UltraTabPageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents LinesBindingSource As BindingSource
@@ -70,7 +70,7 @@ Partial Class GroupCommentsForm
         Me.LetterColorPicker = New CapaUtil.TellaNoEditorColor()
         Me.GroupBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.CommentGroupsDataSet = New CapaDatos.DsGrupoComentarios()
-        Me.ItemPreview = New CapaUtil.ImageSelector()
+        Me.ItemPreview = New CapaUtil.zPLU()
         Me.BackgroundColorPicker = New CapaUtil.TellaNoEditorColor()
         Me.LblColor_Letra = New System.Windows.Forms.Label()
         Me.LblColor_Fondo = New System.Windows.Forms.Label()
@@ -222,7 +222,7 @@ Partial Class GroupCommentsForm
         Me.ItemPreview.TabIndex = 0
         Me.ItemPreview.TabStop = False
         Me.ItemPreview.TamanyoBorde = 1
-        Me.ItemPreview.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Boton_ContornoRecto
+        Me.ItemPreview.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'BackgroundColorPicker
         '

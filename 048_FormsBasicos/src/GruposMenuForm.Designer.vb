@@ -43,7 +43,7 @@ Partial Class GruposMenuForm
         Me.BrowseGraphicButton = New System.Windows.Forms.Button()
         Me.CodigoBuscar = New CapaUtil.TellaNoBotonBuscador()
         Me.GraficoLabel = New System.Windows.Forms.Label()
-        Me.ZPLU1 = New ImageSelector()
+        Me.ZPLU1 = New CapaUtil.zPLU()
         Me.GraphicTextEditor = New CapaUtil.TellaNoEditorTexto()
         Me.DescripcionLabel = New System.Windows.Forms.Label()
         Me.TextoLinea1Label = New System.Windows.Forms.Label()
@@ -231,7 +231,7 @@ Partial Class GruposMenuForm
         Me.ZPLU1.TabStop = False
         Me.ZPLU1.TamanyoBorde = 1
         Me.ZPLU1.Text = "ZPLU1"
-        Me.ZPLU1.TipoVisualizacion = ImageSelector.enumTipoVisualizacion.Imagen
+        Me.ZPLU1.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.Grafico
         '
         'GraphicTextEditor
         '
@@ -618,7 +618,7 @@ Partial Class GruposMenuForm
     Friend WithEvents ColorFondo As CapaUtil.TellaNoEditorColor
     Friend WithEvents ColorLetra As CapaUtil.TellaNoEditorColor
     Friend WithEvents GraphicTextEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents ZPLU1 As ImageSelector
+    Friend WithEvents ZPLU1 As CapaUtil.zPLU
     Friend WithEvents BrowseGraphicButton As System.Windows.Forms.Button
     Friend WithEvents CodigoBuscar As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents MainTabControl As CapaUtil.TellaNoPestanya

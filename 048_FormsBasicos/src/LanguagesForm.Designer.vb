@@ -25,7 +25,7 @@ Partial Public Class LanguagesForm
         Me.LanguagesDataSet = New CapaDatos.DsIdiomas()
         Me.Ruta_Bandera_IdiomaLabel1 = New System.Windows.Forms.Label()
         Me.Ruta_Bandera_Idioma = New CapaUtil.TellaNoEditorTexto()
-        Me.Ruta_Bandera_IdiomazPLU = New CapaUtil.ImageSelector()
+        Me.Ruta_Bandera_IdiomazPLU = New CapaUtil.zPLU()
         Me.Descripcion = New CapaUtil.TellaNoEditorTexto()
         Me.Codigo = New CapaUtil.TellaNoEditorNumerico()
         Me.CodigoBuscar = New CapaUtil.TellaNoBotonBuscador()
@@ -173,7 +173,7 @@ Partial Public Class LanguagesForm
         Me.Ruta_Bandera_IdiomazPLU.TabIndex = 0
         Me.Ruta_Bandera_IdiomazPLU.TabStop = False
         Me.Ruta_Bandera_IdiomazPLU.TamanyoBorde = 1
-        Me.Ruta_Bandera_IdiomazPLU.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Imagen
+        Me.Ruta_Bandera_IdiomazPLU.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.Grafico
         '
         'Descripcion
         '
@@ -299,7 +299,7 @@ Partial Public Class LanguagesForm
     Friend WithEvents BindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents LanguagesDataSet As CapaDatos.DsIdiomas
     Friend WithEvents Codigo As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents Ruta_Bandera_IdiomazPLU As CapaUtil.ImageSelector
+    Friend WithEvents Ruta_Bandera_IdiomazPLU As CapaUtil.zPLU
     Friend WithEvents Ruta_Bandera_Idioma As CapaUtil.TellaNoEditorTexto
     Friend WithEvents Ruta_Bandera_IdiomaLabel1 As System.Windows.Forms.Label
     Friend WithEvents Label1 As System.Windows.Forms.Label

@@ -546,7 +546,7 @@ Partial Class MaxiPantallaEditorForm
         Me.InsertPlusContainer.TabStop = False
         Me.InsertPlusContainer.TamanyoBordePLUs = 1
         Me.InsertPlusContainer.Text = "ZContenedorPLUs2"
-        Me.InsertPlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
+        Me.InsertPlusContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.InsertPlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'DepartmentsPlusContainer
@@ -576,7 +576,7 @@ Partial Class MaxiPantallaEditorForm
         Me.DepartmentsPlusContainer.TabStop = False
         Me.DepartmentsPlusContainer.TamanyoBordePLUs = 1
         Me.DepartmentsPlusContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentsPlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
+        Me.DepartmentsPlusContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartmentsPlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'HeaderBindingSource
@@ -617,7 +617,7 @@ Partial Class MaxiPantallaEditorForm
         Me.MaxiPantallaEditionContainer.TabStop = False
         Me.MaxiPantallaEditionContainer.TamanyoBordePLUs = 1
         Me.MaxiPantallaEditionContainer.Text = "ZContenedorPLUs1"
-        Me.MaxiPantallaEditionContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
+        Me.MaxiPantallaEditionContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.MaxiPantallaEditionContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'MainTabControl
@@ -701,7 +701,7 @@ Partial Class MaxiPantallaEditorForm
         Me.ReorderSourceContainer.TabStop = False
         Me.ReorderSourceContainer.TamanyoBordePLUs = 1
         Me.ReorderSourceContainer.Text = "ZContenedorPLUs1"
-        Me.ReorderSourceContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
+        Me.ReorderSourceContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.ReorderSourceContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ReorderPanel
@@ -757,7 +757,7 @@ Partial Class MaxiPantallaEditorForm
         Me.ReorderTargetContainer.TabStop = False
         Me.ReorderTargetContainer.TamanyoBordePLUs = 1
         Me.ReorderTargetContainer.Text = "ZContenedorPLUs1"
-        Me.ReorderTargetContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.LetraYGrafico
+        Me.ReorderTargetContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.ReorderTargetContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'SelectColumnButton

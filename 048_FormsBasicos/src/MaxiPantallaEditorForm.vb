@@ -19,7 +19,7 @@ Partial Public Class MaxiPantallaEditorForm
     Private bInsert As Boolean
     Private ModAcc As EditorMode
     Private IndiceActual As Integer
-    Private PLuOri_REO As ImageSelector
+    Private PLuOri_REO As CapaUtil.zPLU
     Private TeclaSeleccionada As zLaTecla
     Private ReadOnly TablaTeclas As Hashtable
     Private EditarImagenPulVis As Boolean = False

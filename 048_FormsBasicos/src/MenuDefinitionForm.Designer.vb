@@ -44,15 +44,15 @@ Partial Class MenuDefinitionForm
     Friend WithEvents SearchButton08 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents PrimaryButton08 As CapaUtil.TellaNoBotonMto
     Friend WithEvents SearchButton09 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents PluControl01 As CapaUtil.ImageSelector
-    Friend WithEvents PluControl02 As CapaUtil.ImageSelector
-    Friend WithEvents PluControl03 As CapaUtil.ImageSelector
-    Friend WithEvents PluControl04 As CapaUtil.ImageSelector
-    Friend WithEvents PluControl05 As CapaUtil.ImageSelector
-    Friend WithEvents PluControl06 As CapaUtil.ImageSelector
-    Friend WithEvents PluControl07 As CapaUtil.ImageSelector
-    Friend WithEvents PluControl08 As CapaUtil.ImageSelector
-    Friend WithEvents PluControl09 As CapaUtil.ImageSelector
+    Friend WithEvents PluControl01 As CapaUtil.zPLU
+    Friend WithEvents PluControl02 As CapaUtil.zPLU
+    Friend WithEvents PluControl03 As CapaUtil.zPLU
+    Friend WithEvents PluControl04 As CapaUtil.zPLU
+    Friend WithEvents PluControl05 As CapaUtil.zPLU
+    Friend WithEvents PluControl06 As CapaUtil.zPLU
+    Friend WithEvents PluControl07 As CapaUtil.zPLU
+    Friend WithEvents PluControl08 As CapaUtil.zPLU
+    Friend WithEvents PluControl09 As CapaUtil.zPLU
     Friend WithEvents TabControlEditor As CapaUtil.TellaNoPestanya
     Friend WithEvents UltraTabSharedControlsPage1 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl

@@ -51,15 +51,15 @@ Partial Public Class MenuDefinitionForm
     ''' There is one image selector per dish level, numbered the same way as the grids and button
     ''' pairs below.
     ''' </summary>
-    Friend WithEvents _pluSelector1 As ImageSelector
-    Friend WithEvents _pluSelector2 As ImageSelector
-    Friend WithEvents _pluSelector3 As ImageSelector
-    Friend WithEvents _pluSelector4 As ImageSelector
-    Friend WithEvents _pluSelector5 As ImageSelector
-    Friend WithEvents _pluSelector6 As ImageSelector
-    Friend WithEvents _pluSelector7 As ImageSelector
-    Friend WithEvents _pluSelector8 As ImageSelector
-    Friend WithEvents _pluSelector9 As ImageSelector
+    Friend WithEvents _pluSelector1 As CapaUtil.zPLU
+    Friend WithEvents _pluSelector2 As CapaUtil.zPLU
+    Friend WithEvents _pluSelector3 As CapaUtil.zPLU
+    Friend WithEvents _pluSelector4 As CapaUtil.zPLU
+    Friend WithEvents _pluSelector5 As CapaUtil.zPLU
+    Friend WithEvents _pluSelector6 As CapaUtil.zPLU
+    Friend WithEvents _pluSelector7 As CapaUtil.zPLU
+    Friend WithEvents _pluSelector8 As CapaUtil.zPLU
+    Friend WithEvents _pluSelector9 As CapaUtil.zPLU
     ''' <summary>
     ''' In the Infragistics tab control, controls placed on the shared controls page are shown on
     ''' every tab. Anything that must stay visible whatever tab is selected belongs there, not on a

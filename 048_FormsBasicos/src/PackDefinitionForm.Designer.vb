@@ -1874,7 +1874,7 @@ Partial Public Class PackDefinitionForm
         Me.PluContainer1.TabStop = False
         Me.PluContainer1.TamanyoBordePLUs = 1
         Me.PluContainer1.Text = "ZContenedorPLUs1"
-        Me.PluContainer1.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Defecto
+        Me.PluContainer1.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.PluContainer1.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'PluContainer2
@@ -1907,7 +1907,7 @@ Partial Public Class PackDefinitionForm
         Me.PluContainer2.TabStop = False
         Me.PluContainer2.TamanyoBordePLUs = 1
         Me.PluContainer2.Text = "ZContenedorPLUs1"
-        Me.PluContainer2.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Defecto
+        Me.PluContainer2.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.PluContainer2.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'Panel1

@@ -476,7 +476,7 @@ Partial Class PerfilFastFoodForm
         Me.PlusContainer.TabStop = False
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
-        Me.PlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Multilinea
+        Me.PlusContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'btn_departamentos
@@ -742,7 +742,7 @@ Partial Class PerfilFastFoodForm
         Me.DepartmentContainer.TabStop = False
         Me.DepartmentContainer.TamanyoBordePLUs = 1
         Me.DepartmentContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Multilinea
+        Me.DepartmentContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartmentContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'ug_familias

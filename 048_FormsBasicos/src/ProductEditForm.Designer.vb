@@ -94,7 +94,7 @@ Partial Class ProductEditForm
         Me.DsArticulos = New CapaDatos.DsArticulos
         Me.Color_FondoUltraColorPicker = New CapaUtil.TellaNoEditorColor
         Me.cmdBuscarGrafico = New System.Windows.Forms.Button
-        Me.ZPLU1 = New ProductTile
+        Me.ZPLU1 = New CapaUtil.zPLU
         Me.Color_FondoLabel = New System.Windows.Forms.Label
         Me.MtoDepartamento = New CapaUtil.TellaNoBotonMto
         Me.Color_LetraLabel = New System.Windows.Forms.Label
@@ -562,7 +562,7 @@ Partial Class ProductEditForm
         Me.ZPLU1.TabStop = False
         Me.ZPLU1.TamanyoBorde = 1
         Me.ZPLU1.Text = "ZPLU1"
-        Me.ZPLU1.TipoVisualizacion = ProductTile.enumTipoVisualizacion.enumTodos
+        Me.ZPLU1.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'Color_FondoLabel
         '
@@ -3175,7 +3175,7 @@ Partial Class ProductEditForm
     Friend WithEvents DsArticulos As CapaDatos.DsArticulos
     Friend WithEvents Color_FondoUltraColorPicker As CapaUtil.TellaNoEditorColor
     Friend WithEvents cmdBuscarGrafico As System.Windows.Forms.Button
-    Friend WithEvents ZPLU1 As ProductTile
+    Friend WithEvents ZPLU1 As CapaUtil.zPLU
     Friend WithEvents Color_FondoLabel As System.Windows.Forms.Label
     Friend WithEvents MtoDepartamento As CapaUtil.TellaNoBotonMto
     Friend WithEvents Color_LetraLabel As System.Windows.Forms.Label

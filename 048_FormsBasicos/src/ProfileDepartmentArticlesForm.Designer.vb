@@ -805,7 +805,7 @@ Partial Class ProfileDepartmentArticlesForm
         Me.MainToolStrip.LayoutStyle = Windows.Forms.ToolStripLayoutStyle.Flow
         Me.MainToolStrip.Location = New System.Drawing.Point(0, 658)
         Me.MainToolStrip.Name = "ToolStrip1"
-        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Normal
+        Me.MainToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.MainToolStrip.Size = New System.Drawing.Size(984, 46)
         Me.MainToolStrip.TabIndex = 33
         Me.MainToolStrip.Text = "ToolStrip1"

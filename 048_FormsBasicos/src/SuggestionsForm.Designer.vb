@@ -393,7 +393,7 @@ Partial Class SuggestionsForm
         Me.DepartmentPluContainer.TabStop = False
         Me.DepartmentPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentPluContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Estandar
+        Me.DepartmentPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'PlusContainer
@@ -422,7 +422,7 @@ Partial Class SuggestionsForm
         Me.PlusContainer.TabStop = False
         Me.PlusContainer.TamanyoBordePLUs = 1
         Me.PlusContainer.Text = "ZContenedorPLUs2"
-        Me.PlusContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.Estandar
+        Me.PlusContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.PlusContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'Panel1

@@ -455,7 +455,7 @@ Partial Class SupplementProfileForm
         Me.DepartmentPluContainer.TabStop = False
         Me.DepartmentPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentPluContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentPluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.NombreYPrecio
+        Me.DepartmentPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'PluContainer
@@ -484,7 +484,7 @@ Partial Class SupplementProfileForm
         Me.PluContainer.TabStop = False
         Me.PluContainer.TamanyoBordePLUs = 1
         Me.PluContainer.Text = "ZContenedorPLUs2"
-        Me.PluContainer.TipoVisualizacion = CapaUtil.ImageSelector.enumTipoVisualizacion.NombreYPrecio
+        Me.PluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         Me.PluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Fila
         '
         'Panel1

@@ -625,7 +625,7 @@ Partial Class TerminalLocksForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyLocksButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 679)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Predeterminado
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(988, 25)
         Me.BottomToolStrip.TabIndex = 54
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -522,7 +522,7 @@ Partial Class TerminalesHoraFelizForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CancelConfigButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 526)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Naranja
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(801, 25)
         Me.BottomToolStrip.TabIndex = 36
         Me.BottomToolStrip.Text = "ToolStrip1"

@@ -511,7 +511,7 @@ Partial Class VirtualWarehouseForm
         Me.DepartmentPluContainer.TabStop = False
         Me.DepartmentPluContainer.TamanyoBordePLUs = 1
         Me.DepartmentPluContainer.Text = "ZContenedorPLUs1"
-        Me.DepartmentPluContainer.TipoVisualizacion = ImageSelector.enumTipoVisualizacion.SoloImagenSoloTextoImagen
+        Me.DepartmentPluContainer.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.Grafico
         Me.DepartmentPluContainer.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'CalculatorKeypad
@@ -581,7 +581,7 @@ Partial Class VirtualWarehouseForm
         Me.PluContainerPanel.TabStop = False
         Me.PluContainerPanel.TamanyoBordePLUs = 1
         Me.PluContainerPanel.Text = "ZContenedorPLUs1"
-        Me.PluContainerPanel.TipoVisualizacion = ImageSelector.enumTipoVisualizacion.SoloImagenSoloTextoImagen
+        Me.PluContainerPanel.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.Grafico
         Me.PluContainerPanel.zModoSeleccion = CapaUtil.zContenedorPLUs.enumSeleccion.Nada
         '
         'FormAlmacenes_Virtuales

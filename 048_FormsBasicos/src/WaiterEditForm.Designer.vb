@@ -1,4 +1,4 @@
-Imports CapaUtil.ToolStripBDP
+Imports CapaUtil.ToolStripRENVEREL
 Partial Class WaiterEditForm
     Inherits CapaUtil.zFormBase
 
@@ -1437,7 +1437,7 @@ Partial Class WaiterEditForm
         Me.BottomToolStrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyAccessButton})
         Me.BottomToolStrip.Location = New System.Drawing.Point(0, 539)
         Me.BottomToolStrip.Name = "ToolStrip1"
-        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripBDP.EnumPaletaColores.Office11_Negro
+        Me.BottomToolStrip.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.BottomToolStrip.Size = New System.Drawing.Size(753, 25)
         Me.BottomToolStrip.TabIndex = 32
         Me.BottomToolStrip.Text = "ToolStrip1"
