@@ -126,7 +126,7 @@ Partial Public Class ArticulosCartaElectronicaForm
     Private Sub ClearImageButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearImageButton.Click
 
         Me.Label3.Focus()
-        Me.Ruta_Grafico.Fichero = ""
+        Me.Ruta_Grafico.RutaImagen = ""
         Me.Ruta_Grafico.Text = ""
         ' Commits the cleared path to the current row.
         Me.ArticuloBindingSource.EndEdit()

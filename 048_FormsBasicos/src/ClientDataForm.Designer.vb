@@ -32,7 +32,7 @@ Partial Class ClientDataForm
     Friend WithEvents LblNombre_Fiscal As System.Windows.Forms.Label
     Friend WithEvents Nombre_Fiscal As CapaUtil.TellaNoEditorTexto
     Friend WithEvents LblCodigo As System.Windows.Forms.Label
-    Friend WithEvents SearchButton As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents SearchButton As System.Windows.Forms.ToolStripButton
     Friend WithEvents CodigoBuscar As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents MaintenanceButton As CapaUtil.TellaNoBotonMto
     Friend WithEvents TabPageExtra As Infragistics.Win.UltraWinTabControl.UltraTabPageControl

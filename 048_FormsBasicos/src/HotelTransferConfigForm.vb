@@ -27,7 +27,7 @@ Public Class HotelTransferConfigForm
             Me.ConsultarDatos()
 
             Me.TerminalEditor.Value = Me.IdTerminal
-            Me.CodTerminalLabel.Value = Me.IdTerminal
+            Me.CodTerminalLabel.Text = Me.IdTerminal
 
             ' No saved row for this terminal: add one keyed by IdTerminal so the bound editors
             ' have a record to edit.

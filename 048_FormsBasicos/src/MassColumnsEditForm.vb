@@ -638,7 +638,7 @@ Public Class MassColumnsEditForm
 
             End If
             If _Tipo = "Int32" Then
-                zClss.Modificar_Registro_UltraGrid(_Tabla, ColorPicker.ColorWin32)
+                zClss.Modificar_Registro_UltraGrid(_Tabla, ColorPicker.ColorOle)
             End If
             If _Tipo = "DateTime" Then
                 zClss.Modificar_Registro_UltraGrid(_Tabla, DateEditor.DateTime)
@@ -670,7 +670,7 @@ Public Class MassColumnsEditForm
                 End If
             End If
             If _Tipo = "Int32" Then
-                zClss_TodosConTodas.Modificar_Registro_DataSource(_Tabla, ColorPicker.ColorWin32)
+                zClss_TodosConTodas.Modificar_Registro_DataSource(_Tabla, ColorPicker.ColorOle)
             End If
         End If
         ' Only this target writes the invoice, document, tariff and gender options; colours are

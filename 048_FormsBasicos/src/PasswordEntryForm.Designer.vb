@@ -57,7 +57,7 @@ Partial Class PasswordEntryForm
         Me.ConfirmButton.Name = "CeldasCambiarContraseña"
         Me.ConfirmButton.Size = New System.Drawing.Size(150, 33)
         Me.ConfirmButton.TabIndex = 1
-        Me.ConfirmButton.TextoBtn = "Eliminar"
+        Me.ConfirmButton.Text = "Eliminar"
         '
         'CancelButton
         '
@@ -66,7 +66,7 @@ Partial Class PasswordEntryForm
         Me.CancelButton.Name = "TellaNoEditorTextoDerecha_sencilleA1"
         Me.CancelButton.Size = New System.Drawing.Size(150, 33)
         Me.CancelButton.TabIndex = 1
-        Me.CancelButton.TextoBtn = "Insertar con Picc"
+        Me.CancelButton.Text = "Insertar con Picc"
         '
         'VerContraseñaBotonNaranja
         '
@@ -75,7 +75,7 @@ Partial Class PasswordEntryForm
         Me.VerContraseñaBotonNaranja.Name = "VerContraseñaBotonNaranja"
         Me.VerContraseñaBotonNaranja.Size = New System.Drawing.Size(150, 33)
         Me.VerContraseñaBotonNaranja.TabIndex = 1
-        Me.VerContraseñaBotonNaranja.TextoBtn = "Ver contraseña"
+        Me.VerContraseñaBotonNaranja.Text = "Ver contraseña"
         '
         'PasswordLabel
         '

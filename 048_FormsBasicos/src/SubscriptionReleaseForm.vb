@@ -34,16 +34,16 @@ Public Class SubscriptionReleaseForm
     MyBase.wlT_AlCargarForm()
 
     With PasswordEditor
-      .CMProp_Alineacion = TellaNoEditorTexto.CMte_TipoAlineacion.CMte_Derecha
+      .TextAlign = HorizontalAlignment.Right
       ' 80 matches the designer MaxLength of this editor; change both together.
-      .CMProp_LongitudMaxima = 80
-      .CMProp_PasswChar = "*"c
+      .MaxLength = 80
+      .PasswordChar = "*"c
     End With
     LblPassword.Text = ML(LblPassword.Text)
 
     With DistributorIdEditor
-      .CMProp_Alineacion = TellaNoEditorTexto.CMte_TipoAlineacion.CMte_Derecha
-      .CMProp_LongitudMaxima = 80
+      .TextAlign = HorizontalAlignment.Right
+      .MaxLength = 80
     End With
     DistributorIdLabel.Text = ML(DistributorIdLabel.Text)
   End Sub

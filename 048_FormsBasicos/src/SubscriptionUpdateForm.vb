@@ -36,17 +36,17 @@ Public Class SubscriptionUpdateForm
     MyBase.wlT_AlCargarForm()
 
     With PasswordEditor
-      .CMProp_Alineacion = TellaNoEditorTexto.CMte_TipoAlineacion.CMte_Derecha
+      .TextAlign = HorizontalAlignment.Right
       ' 80 matches the designer MaxLength of this editor; change both together.
-      .CMProp_LongitudMaxima = 80
-      .CMProp_PasswChar = "*"c
+      .MaxLength = 80
+      .PasswordChar = "*"c
     End With
     LblPassword.Text = ML(LblPassword.Text)
 
     With DistributorIdEditor
-      .CMProp_Alineacion = TellaNoEditorTexto.CMte_TipoAlineacion.CMte_Derecha
+      .TextAlign = HorizontalAlignment.Right
       ' Same 80-character limit as the password, but no mask character.
-      .CMProp_LongitudMaxima = 80
+      .MaxLength = 80
     End With
     DistributorIdLabel.Text = ML(DistributorIdLabel.Text)
   End Sub

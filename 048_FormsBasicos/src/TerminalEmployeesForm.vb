@@ -8,7 +8,7 @@ Public Class TerminalEmployeesForm
     ''' </summary>
     Public WriteOnly Property IDTerminal() As Integer
         Set(ByVal Value As Integer)
-            Me.Codigo.EditorValue = Value
+            Me.Codigo.Value = Value
         End Set
     End Property
 

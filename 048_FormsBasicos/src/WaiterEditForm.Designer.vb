@@ -1389,7 +1389,7 @@ Partial Class WaiterEditForm
         '
         Appearance28.BackColor = System.Drawing.Color.White
         Me.MainTabControl.ActiveTabAppearance = Appearance28
-        Me.MainTabControl.AlphaBlendMode = Infragistics.Win.AlphaBlendMode.[On]
+        Me.MainTabControl.AlphaBlendMode = Infragistics.Win.AlphaBlendMode.Optimized
         Appearance29.BackColorAlpha = Infragistics.Win.Alpha.Opaque
         Appearance29.BorderAlpha = Infragistics.Win.Alpha.Opaque
         Appearance29.ForegroundAlpha = Infragistics.Win.Alpha.Opaque
