@@ -281,7 +281,7 @@ Public Class ColorSettingsForm
         ' The text holds up to two parts split by "|". The first becomes Text and the second
         ' becomes Text2. Empty parts are dropped, so "A||B" and "|A|B" both give Text = "A" and
         ' Text2 = "B", and "|B" puts B in Text.
-        Dim Valores As String() = Traduc(13146).Split("|", StringSplitOptions.RemoveEmptyEntries)
+        Dim Valores As String() = Traduc(13146).Split(New String() {"|"}, StringSplitOptions.RemoveEmptyEntries)
 
         ' On an empty array GetUpperBound(0) is -1. With no parts Text keeps its previous value,
         ' but Text2 is still cleared.
@@ -295,7 +295,7 @@ Public Class ColorSettingsForm
         End If
 
         ' Same two-part rule as KeyThree.
-        Valores = Traduc(13147).Split("|", StringSplitOptions.RemoveEmptyEntries)
+        Valores = Traduc(13147).Split(New String() {"|"}, StringSplitOptions.RemoveEmptyEntries)
 
         If Valores.GetUpperBound(0) >= 0 Then
             KeyFour.Text = Valores(0)

@@ -1,6 +1,5 @@
 Imports CapaRecursos
 Imports CapaUtil
-Imports syncfusion = Syncfusion.Windows.Forms
 Imports traducs.translator
 
 ''' <summary>
