@@ -235,6 +235,9 @@ namespace Infragistics.Win.UltraWinTabControl
                 if (h.Value.Contains(e.Location) && h.Key.Enabled) { SelectedTab = h.Key; break; }
         }
 
+        /// <summary>Holds back layout and painting while many tabs change; EndUpdate shows the result once.</summary>
+        public void BeginUpdate() { SuspendLayout(); }
+        public void EndUpdate() { ResumeLayout(); Invalidate(); }
         public void BeginInit() { }
         public void EndInit() { ShowSelectedPage(); }
     }
