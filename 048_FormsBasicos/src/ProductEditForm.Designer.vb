@@ -94,7 +94,7 @@ Partial Class ProductEditForm
         Me.DsArticulos = New CapaDatos.DsArticulos
         Me.Color_FondoUltraColorPicker = New CapaUtil.TellaNoEditorColor
         Me.cmdBuscarGrafico = New System.Windows.Forms.Button
-        Me.ZPLU1 = New ProductTile
+        Me.ZPLU1 = New CapaUtil.zPLU
         Me.Color_FondoLabel = New System.Windows.Forms.Label
         Me.MtoDepartamento = New CapaUtil.TellaNoBotonMto
         Me.Color_LetraLabel = New System.Windows.Forms.Label
@@ -562,7 +562,7 @@ Partial Class ProductEditForm
         Me.ZPLU1.TabStop = False
         Me.ZPLU1.TamanyoBorde = 1
         Me.ZPLU1.Text = "ZPLU1"
-        Me.ZPLU1.TipoVisualizacion = ProductTile.enumTipoVisualizacion.enumTodos
+        Me.ZPLU1.TipoVisualizacion = CapaUtil.zPLU.enumTipoVisualizacion.GráficoYLetras
         '
         'Color_FondoLabel
         '
@@ -2914,7 +2914,7 @@ Partial Class ProductEditForm
         Me.tsInferior.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.Flow
         Me.tsInferior.Location = New System.Drawing.Point(0, 651)
         Me.tsInferior.Name = "tsInferior"
-        Me.tsInferior.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.Normal
+        Me.tsInferior.PaletaColor = CapaUtil.ToolStripRENVEREL.EnumPaletaColores.PorDefecto
         Me.tsInferior.Size = New System.Drawing.Size(977, 23)
         Me.tsInferior.TabIndex = 387
         Me.tsInferior.Text = "ToolStrip1"
@@ -3166,5 +3166,216 @@ Partial Class ProductEditForm
         Me.ResumeLayout(False)
 
     End Sub
+
+    Private components As System.ComponentModel.IContainer
+    Friend WithEvents UltraTabPageControl25 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents Color_LetraUltraColorPicker As CapaUtil.TellaNoEditorColor
+    Friend WithEvents ArticulosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents DsArticulos As CapaDatos.DsArticulos
+    Friend WithEvents Color_FondoUltraColorPicker As CapaUtil.TellaNoEditorColor
+    Friend WithEvents cmdBuscarGrafico As System.Windows.Forms.Button
+    Friend WithEvents ZPLU1 As CapaUtil.zPLU
+    Friend WithEvents Color_FondoLabel As System.Windows.Forms.Label
+    Friend WithEvents MtoDepartamento As CapaUtil.TellaNoBotonMto
+    Friend WithEvents Color_LetraLabel As System.Windows.Forms.Label
+    Friend WithEvents Ruta_GraficoLabel As System.Windows.Forms.Label
+    Friend WithEvents DeptoBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents Ruta_GraficoUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Label14 As System.Windows.Forms.Label
+    Friend WithEvents Descripcion_AbreviadaLabel As System.Windows.Forms.Label
+    Friend WithEvents CADepartamento As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Descripcion_AbreviadaUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Cod_Depto_VentaUltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_TicketLabel As System.Windows.Forms.Label
+    Friend WithEvents Cod_Depto_VentaLabel As System.Windows.Forms.Label
+    Friend WithEvents Descripcion_TicketUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion_Graf_Lin_3UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion_DisplayLabel As System.Windows.Forms.Label
+    Friend WithEvents Descripcion_Graf_Lin_3Label As System.Windows.Forms.Label
+    Friend WithEvents Descripcion_DisplayUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion_Graf_Lin_2UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion_CocinaLabel As System.Windows.Forms.Label
+    Friend WithEvents Descripcion_Graf_Lin_2Label As System.Windows.Forms.Label
+    Friend WithEvents Descripcion_CocinaUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion_Graf_Lin_1UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion_Graf_Lin_1Label As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents PVP1UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP5UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1Label As System.Windows.Forms.Label
+    Friend WithEvents PVP5Label As System.Windows.Forms.Label
+    Friend WithEvents PVP4UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP2Label As System.Windows.Forms.Label
+    Friend WithEvents PVP4Label As System.Windows.Forms.Label
+    Friend WithEvents PVP2UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP3UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP3Label As System.Windows.Forms.Label
+    Friend WithEvents GroupBox10 As System.Windows.Forms.GroupBox
+    Friend WithEvents Codigo_IVA_VentaUltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Impresora_AuxLabel As System.Windows.Forms.Label
+    Friend WithEvents IVAVBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents Impresora_AuxEditorTexto As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents MtoIVAV As CapaUtil.TellaNoBotonMto
+    Friend WithEvents Codigo_IVA_VentaLabel As System.Windows.Forms.Label
+    Friend WithEvents CAIVAVenta As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents UltraTabPageControl26 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents GroupBox42 As System.Windows.Forms.GroupBox
+    Friend WithEvents LblRegimenIVA_Forzado As System.Windows.Forms.Label
+    Friend WithEvents RegimenIVA_Forzado As CapaUtil.TellaNoEditorCombo
+    Friend WithEvents Producto_ServicioDos As CapaUtil.TellaNoEditorOption
+    Friend WithEvents GroupBox13 As System.Windows.Forms.GroupBox
+    Friend WithEvents ActivarComentAutoUltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents MtoComentario As CapaUtil.TellaNoBotonMto
+    Friend WithEvents ComentarioBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents CAComentario As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Codigo_Perfil_ComentarioLabel As System.Windows.Forms.Label
+    Friend WithEvents Codigo_Perfil_ComentarioUltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
+    Friend WithEvents Precio_Modificable As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_PesoUltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Confirmacion_PrecioUltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Descripcion_LibreUltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_No_Avisar_Si_Precio_O_Uds_CeroUltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents UltraTabPageControl27 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents Descripcion_Proporcion_1Label As System.Windows.Forms.Label
+    Friend WithEvents Es_Activar_Proporcion_9UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Activar_Proporcion_8UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Activar_Proporcion_7UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Activar_Proporcion_6UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Activar_Proporcion_5UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Activar_Proporcion_4UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Activar_Proporcion_3UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents PVP5_Proporcion_3UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Es_Activar_Proporcion_2UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents PVP5_Proporcion_4UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP5_Proporcion_2UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP5_Proporcion_5UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_1UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents PVP4_Proporcion_3UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_9UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion_Proporcion_8UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents PVP5_Proporcion_6UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_7UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents PVP4_Proporcion_4UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_6UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents PVP5_Proporcion_7UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_5UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents PVP4_Proporcion_2UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_4UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents PVP5_Proporcion_8UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_3UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents PVP4_Proporcion_5UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_2UltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents PVP5_Proporcion_9UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Descripcion_Proporcion_2Label As System.Windows.Forms.Label
+    Friend WithEvents PVP3_Proporcion_2UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_9UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP4_Proporcion_6UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_8UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP3_Proporcion_3UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_7UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP4_Proporcion_7UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_6UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP2_Proporcion_2UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_5UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP4_Proporcion_8UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_4UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP3_Proporcion_4UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_3UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP4_Proporcion_9UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_2UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP2_Proporcion_3UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP1_Proporcion_2Label As System.Windows.Forms.Label
+    Friend WithEvents PVP3_Proporcion_5UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents PVP2_Proporcion_4UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents PVP3_Proporcion_6UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents PVP2_Proporcion_5UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents PVP3_Proporcion_7UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP2_Proporcion_9UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP2_Proporcion_6UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP2_Proporcion_8UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP3_Proporcion_8UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP3_Proporcion_9UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents PVP2_Proporcion_7UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents UltraTabPageControl28 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents GroupBox20 As System.Windows.Forms.GroupBox
+    Friend WithEvents Descripcion_CombinadoLabel As System.Windows.Forms.Label
+    Friend WithEvents Descripcion_CombinadoUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Es_CombinableUltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents GroupBox17 As System.Windows.Forms.GroupBox
+    Friend WithEvents CAMaxi As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents MtoMAxi As CapaUtil.TellaNoBotonMto
+    Friend WithEvents MaxiBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents MtoDepto2 As CapaUtil.TellaNoBotonMto
+    Friend WithEvents Depto2Buscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents CADepto2 As CapaUtil.TellaNoLabelAsociado
+    Friend WithEvents Tipo_Asociacion_CombinadoUltraOptionSet As CapaUtil.TellaNoEditorOption
+    Friend WithEvents Codigo_Depto_Asoc_CombinadoUltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Codigo_Depto_Asoc_CombinadoLabel As System.Windows.Forms.Label
+    Friend WithEvents Codigo_Maxipantalla_Asoc_CombinadoUltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Codigo_Maxipantalla_Asoc_CombinadoLabel As System.Windows.Forms.Label
+    Friend WithEvents GroupBox14 As System.Windows.Forms.GroupBox
+    Friend WithEvents Precio_Base_Combinado_1UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Base_Combinado_5UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Base_Combinado_1Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Base_Combinado_5Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Base_Combinado_4UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Base_Combinado_2Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Base_Combinado_4Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Base_Combinado_2UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Base_Combinado_3UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Base_Combinado_3Label As System.Windows.Forms.Label
+    Friend WithEvents GroupBox16 As System.Windows.Forms.GroupBox
+    Friend WithEvents Obligatoriedad_CombinadoUltraOptionSet As CapaUtil.TellaNoEditorOption
+    Friend WithEvents Es_Activar_Siempre_CombinadoUltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Precio_Aux_Combinado_1Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Aux_Combinado_1UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Aux_Combinado_2Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Aux_Combinado_2UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Aux_Combinado_3Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Aux_Combinado_3UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Aux_Combinado_4Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Aux_Combinado_4UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents Precio_Aux_Combinado_5Label As System.Windows.Forms.Label
+    Friend WithEvents Precio_Aux_Combinado_5UltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents UltraTabPageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents FlexAlternativos As CapaUtil.TellaNoGrid
+    Friend WithEvents AlternativosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UltraTabPageControl19 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
+    Friend WithEvents MarcoTpv As CapaUtil.TellaNoPestanya
+    Friend WithEvents UltraTabSharedControlsPage4 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents EscandallosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents UltimosPreciosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents CoeficientesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PreciosPactadosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents StockBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TarifasFacturBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents AlergiasBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents PerfilSuplementosBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TyCDefinicionBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents TyCBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents CodigoBuscar As CapaUtil.TellaNoBotonBuscador
+    Friend WithEvents CodigoLabel As System.Windows.Forms.Label
+    Friend WithEvents CodigoUltraMaskedEdit As CapaUtil.TellaNoEditorNumerico
+    Friend WithEvents DescripcionLabel As System.Windows.Forms.Label
+    Friend WithEvents DescripcionUltraMaskedEdit As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents tsInferior As CapaUtil.TellaNoToolStrip
+    Friend WithEvents ToolStripSeparatorA As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BuscarArticulos As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ZDsConfiguracionDisenyo1 As CapaUtil.zDsConfiguracionDisenyo
+    Friend WithEvents MarcoGeneral As CapaUtil.TellaNoPestanya
+    Friend WithEvents UltraTabSharedControlsPage3 As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents PerfilSuplementosBindingSource1 As System.Windows.Forms.BindingSource
+    Friend WithEvents UltimoCodigo As System.Windows.Forms.Label
+    Friend WithEvents LblUltimaModificacion As System.Windows.Forms.Label
 
 End Class
