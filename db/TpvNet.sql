@@ -771,6 +771,25 @@ CREATE TABLE [dbo].[Articulos] (
 )
 GO
 
+CREATE TABLE [dbo].[Articulos_Alergias] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Alergia] decimal(5, 0) NULL,
+    CONSTRAINT [PK_Articulos_Alergias] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Articulos_Alternativos] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Alternativo] varchar(255) NULL,
+    [Codigo_Proveedor] decimal(6, 0) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Tipo] decimal(1, 0) NULL,
+    CONSTRAINT [PK_Articulos_Alternativos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Articulos_CartaElectronica_Cabecera] (
     [Articulo] decimal(13, 0) NOT NULL,
     [Ruta_Grafico] varchar(255) NULL,
@@ -1067,6 +1086,14 @@ CREATE TABLE [dbo].[Articulos_Perfil] (
 )
 GO
 
+CREATE TABLE [dbo].[Articulos_PerfilSuplementos] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_PerfilSuplementos] decimal(5, 0) NULL,
+    CONSTRAINT [PK_Articulos_PerfilSuplementos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Articulos_PreciosPactados] (
     [Codigo] decimal(13, 0) NOT NULL,
     [Numero] decimal(2, 0) NOT NULL,
@@ -1145,6 +1172,16 @@ CREATE TABLE [dbo].[Articulos_TyC] (
     [CodigoAlternativo] varchar(255) NULL,
     [CodigoAlternativoBDP] int NULL,
     CONSTRAINT [PK_Articulos_TyC] PRIMARY KEY ([Articulo], [D1], [D2], [D3])
+)
+GO
+
+CREATE TABLE [dbo].[Articulos_TyC_Definicion] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [NumD] decimal(1, 0) NOT NULL,
+    [IdLinea] decimal(5, 0) NOT NULL,
+    [Posicion_Visual] decimal(5, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Articulos_TyC_Definicion] PRIMARY KEY ([Codigo], [NumD], [IdLinea])
 )
 GO
 

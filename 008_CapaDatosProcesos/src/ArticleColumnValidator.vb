@@ -543,22 +543,22 @@ Partial Public Class ArticleColumnValidator
         ' Offer types 3 and above are refused for an article that GetScaleCount finds at least
         ' once. The next four checks apply the same rule with GetPipCount, GetPipAuxCount,
         ' GetScaleGiftCount and GetCustomerEan128Count.
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.GetScaleCount(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.RegaloEnMenus(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
 
         '6. Pip
         bAux = PuedoValidar(row, columna, Traduc(5779), "Tipo_Oferta_Activa", "Cod_Articulo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.GetPipCount(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.RegaloEnFastFood(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
 
         bAux = PuedoValidar(row, columna, Traduc(15215), "Tipo_Oferta_Activa", "Cod_Articulo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.GetPipAuxCount(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.RegaloEnPacks(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
 
         '7. Regalo Balanza
         bAux = PuedoValidar(row, columna, Traduc(5771), "Tipo_Oferta_Activa", "Cod_Articulo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.GetScaleGiftCount(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.RegaloEnBonos(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
 
         '8. EAN128 Cliente
         bAux = PuedoValidar(row, columna, Traduc(5773), "Tipo_Oferta_Activa", "Cod_Articulo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.GetCustomerEan128Count(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa >= 3 AndAlso ArticuloMantenimiento.RegaloEnTratamientos(ArticleRow.Cod_Articulo) > 0 Then ActivaError("")
 
         '9. Oferta Regalo: no se puede regalar un articulo proporcional
         bAux = PuedoValidar(row, columna, Traduc(5778), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo")
@@ -569,23 +569,23 @@ Partial Public Class ArticleColumnValidator
 
         '10. Oferta Regalo: no se puede regalar un articulo balanza
         bAux = PuedoValidar(row, columna, Traduc(5774), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.GetScaleCount(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.RegaloEnMenus(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
 
         '11. Oferta Regalo: no se puede regalar un articulo PIP
         bAux = PuedoValidar(row, columna, Traduc(5780), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.GetPipCount(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.RegaloEnFastFood(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
 
         bAux = PuedoValidar(row, columna, Traduc(15453), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.GetPipAuxCount(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.RegaloEnPacks(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
 
 
         '12. Oferta Regalo: no se puede regalar un articulo Regalo Balanza
         bAux = PuedoValidar(row, columna, Traduc(5776), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.GetScaleGiftCount(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.RegaloEnBonos(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
 
         '13. Oferta Regalo: no se puede regalar un articulo EAN128 Cliente
         bAux = PuedoValidar(row, columna, Traduc(5777), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.GetCustomerEan128Count(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.RegaloEnTratamientos(ArticleRow.Oferta2_Plu_Regalo) > 0 Then ActivaError("")
 
         '14. Oferta Regalo: no se puede regalar un articulo Balanza con Fecha Caducidad
         bAux = PuedoValidar(row, columna, Traduc(21010), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")
@@ -595,23 +595,23 @@ Partial Public Class ArticleColumnValidator
 
         '15. Oferta Regalo: no se puede regalar un articulo Regalo Balanza con Fecha Caducidad
         bAux = PuedoValidar(row, columna, Traduc(21011), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.IsScaleGiftWithExpiry(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.DepartamentoRegaloConFastFood(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
 
         '16. Oferta Regalo: no se puede regalar un articulo EAN Cliente con Fecha Caducidad
         bAux = PuedoValidar(row, columna, Traduc(21012), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.IsCustomerEanWithExpiry(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.DepartamentoRegaloConPacks(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
 
         '17. Oferta Regalo: no se puede regalar un articulo Balanza Peso Fijo
         bAux = PuedoValidar(row, columna, Traduc(21016), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.IsFixedWeightScale(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.DepartamentoRegaloConBonos(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
 
         '18. Oferta Regalo: no se puede regalar un articulo Multiproductos
         bAux = PuedoValidar(row, columna, Traduc(21014), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.IsMultiProduct(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.DepartamentoRegaloConTratamientos(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
 
         '19. Oferta Regalo: no se puede regalar un articulo Multiproductos especial
         bAux = PuedoValidar(row, columna, Traduc(21015), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.IsSpecialMultiProduct(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.DepartamentoRegaloConCombinados(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
 
         ' Each of the four tiers, like a type 1 offer, takes a price or a discount but not both.
         bAux = PuedoValidar(row, columna, Traduc(5764), "Oferta5_Precio_1", "Oferta5_Descuento_1")

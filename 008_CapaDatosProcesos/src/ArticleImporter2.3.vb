@@ -760,7 +760,7 @@ Partial Public Class ArticleImporter2
                             If article.Leer(lineRow.Cod_Articulo) = False Then
                                 priceDifferences = priceDifferences & String.Format(Traducs.Traducs.Traduc(14869) & vbCrLf, lineRow.Serie_Albaran, lineRow.Codigo, lineRow.Linea, lineRow.Cod_Articulo)
                             Else
-                                currentUpc = article.Datos.UPC
+                                currentUpc = article.Article.UPC
 
                                 ' Net cost is the price less the discount percentage: a price of
                                 ' 10 with a 15 discount gives 8.5. It goes through the same price
@@ -818,20 +818,20 @@ Partial Public Class ArticleImporter2
                                                 If article.Leer(articleCode) = True Then
                                                     ' An article is touched only when its first sale
                                                     ' price differs from the file.
-                                                    If article.Datos.PVP1 <> newPvp Then
+                                                    If article.Article.PVP1 <> newPvp Then
                                                         ' Existe diferencia, actualización
                                                         If updateType = 3 Then
                                                             ' Buscar permiso de actualización
                                                             If askConfirmation = True Then
                                                                 ' The dialog defaults to No, so pressing Enter keeps
                                                                 ' the current price.
-                                                                confirmAnswer = zInterCU.MessageBoxRENVEREL(String.Format(Traducs.Traducs.Traduc(7786), articleCode, article.Datos.Descripcion, article.Datos.PVP1, newPvp) & Traducs.Traducs.Traduc(7787), Traducs.Traducs.Traduc(7789), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, MessageBoxStyles.EstiloBasico.Alarma, 0, False)
+                                                                confirmAnswer = zInterCU.MessageBoxRENVEREL(String.Format(Traducs.Traducs.Traduc(7786), articleCode, article.Article.Descripcion, article.Article.PVP1, newPvp) & Traducs.Traducs.Traduc(7787), Traducs.Traducs.Traduc(7789), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, MessageBoxStyles.EstiloBasico.Alarma, 0, False)
                                                             Else
                                                                 confirmAnswer = DialogResult.Yes
                                                             End If
                                                         End If
                                                         If confirmAnswer = DialogResult.Yes Then
-                                                            article.Datos.PVP1 = newPvp
+                                                            article.Article.PVP1 = newPvp
                                                             If useUdSup = True Then
                                                                 ' Margins are recalculated only when the higher-unit
                                                                 ' option is set.
@@ -845,10 +845,10 @@ Partial Public Class ArticleImporter2
                                                                 priceRecords(lineIndex) = New PriceUpdater2.PriceRecord
                                                                 priceRecords(lineIndex).CodArticulo = articleCode
                                                                 priceRecords(lineIndex).PVP1 = newPvp
-                                                                priceRecords(lineIndex).PVP2 = article.Datos.PVP2
-                                                                priceRecords(lineIndex).PVP3 = article.Datos.PVP3
-                                                                priceRecords(lineIndex).PVP4 = article.Datos.PVP4
-                                                                priceRecords(lineIndex).PVP5 = article.Datos.PVP5
+                                                                priceRecords(lineIndex).PVP2 = article.Article.PVP2
+                                                                priceRecords(lineIndex).PVP3 = article.Article.PVP3
+                                                                priceRecords(lineIndex).PVP4 = article.Article.PVP4
+                                                                priceRecords(lineIndex).PVP5 = article.Article.PVP5
                                                             End If
                                                         End If
                                                     End If

@@ -975,83 +975,83 @@ Partial Public Class ArticleImporter2
                                     fGrabar.Leer(Datos(1))
                                 End If
 
-                                fGrabar.FDatosGrabaBasicos.Descripcion = Datos(2)
-                                fGrabar.FDatosGrabaBasicos.CodFamilia = idFamilia
-                                fGrabar.FDatosGrabaBasicos.CodSubfamilia = idSubFamilia
-                                fGrabar.FDatosGrabaBasicos.Uds_Escandalladas = Decimal.Zero
-                                fGrabar.FDatosGrabaBasicos.Cod_IVA_Compra = idIvaCompra
+                                fGrabar.Article.Descripcion = Datos(2)
+                                fGrabar.Article.CodFamilia = idFamilia
+                                fGrabar.Article.CodSubfamilia = idSubFamilia
+                                fGrabar.Article.Uds_Escandalladas = Decimal.Zero
+                                fGrabar.Article.Cod_IVA_Compra = idIvaCompra
 
-                                If Datos(7) = "S" Then fGrabar.FDatosGrabaBasicos.Es_Inventariable = True Else fGrabar.FDatosGrabaBasicos.Es_Inventariable = False
-                                fGrabar.FDatosGrabaBasicos.Cod_Depto_Venta = idDepartamento
+                                If Datos(7) = "S" Then fGrabar.Article.Es_Inventariable = True Else fGrabar.Article.Es_Inventariable = False
+                                fGrabar.Article.Cod_Depto_Venta = idDepartamento
                                 ' For a new article, the UPC and any price whose flag in columns
                                 ' 25 to 30 is N are set to 0. For an existing article, those
                                 ' fields keep the values read by Leer.
                                 If Articulo = False Then
-                                    If Datos(25) = "S" Then fGrabar.FDatosGrabaBasicos.UPC = UPC Else fGrabar.FDatosGrabaBasicos.UPC = Decimal.Zero
-                                    If Datos(26) = "S" Then fGrabar.FDatosGrabaBasicos.PVP1 = PVP1 Else fGrabar.FDatosGrabaBasicos.PVP1 = Decimal.Zero
-                                    If Datos(27) = "S" Then fGrabar.FDatosGrabaBasicos.PVP2 = PVP2 Else fGrabar.FDatosGrabaBasicos.PVP2 = Decimal.Zero
-                                    If Datos(28) = "S" Then fGrabar.FDatosGrabaBasicos.PVP3 = PVP3 Else fGrabar.FDatosGrabaBasicos.PVP3 = Decimal.Zero
-                                    If Datos(29) = "S" Then fGrabar.FDatosGrabaBasicos.PVP4 = PVP4 Else fGrabar.FDatosGrabaBasicos.PVP4 = Decimal.Zero
-                                    If Datos(30) = "S" Then fGrabar.FDatosGrabaBasicos.PVP5 = PVP5 Else fGrabar.FDatosGrabaBasicos.PVP5 = Decimal.Zero
+                                    If Datos(25) = "S" Then fGrabar.Article.UPC = UPC Else fGrabar.Article.UPC = Decimal.Zero
+                                    If Datos(26) = "S" Then fGrabar.Article.PVP1 = PVP1 Else fGrabar.Article.PVP1 = Decimal.Zero
+                                    If Datos(27) = "S" Then fGrabar.Article.PVP2 = PVP2 Else fGrabar.Article.PVP2 = Decimal.Zero
+                                    If Datos(28) = "S" Then fGrabar.Article.PVP3 = PVP3 Else fGrabar.Article.PVP3 = Decimal.Zero
+                                    If Datos(29) = "S" Then fGrabar.Article.PVP4 = PVP4 Else fGrabar.Article.PVP4 = Decimal.Zero
+                                    If Datos(30) = "S" Then fGrabar.Article.PVP5 = PVP5 Else fGrabar.Article.PVP5 = Decimal.Zero
                                 Else
-                                    If Datos(25) = "S" Then fGrabar.FDatosGrabaBasicos.UPC = UPC
-                                    If Datos(26) = "S" Then fGrabar.FDatosGrabaBasicos.PVP1 = PVP1
-                                    If Datos(27) = "S" Then fGrabar.FDatosGrabaBasicos.PVP2 = PVP2
-                                    If Datos(28) = "S" Then fGrabar.FDatosGrabaBasicos.PVP3 = PVP3
-                                    If Datos(29) = "S" Then fGrabar.FDatosGrabaBasicos.PVP4 = PVP4
-                                    If Datos(30) = "S" Then fGrabar.FDatosGrabaBasicos.PVP5 = PVP5
+                                    If Datos(25) = "S" Then fGrabar.Article.UPC = UPC
+                                    If Datos(26) = "S" Then fGrabar.Article.PVP1 = PVP1
+                                    If Datos(27) = "S" Then fGrabar.Article.PVP2 = PVP2
+                                    If Datos(28) = "S" Then fGrabar.Article.PVP3 = PVP3
+                                    If Datos(29) = "S" Then fGrabar.Article.PVP4 = PVP4
+                                    If Datos(30) = "S" Then fGrabar.Article.PVP5 = PVP5
                                 End If
 
-                                fGrabar.FDatosGrabaBasicos.Es_Articulo_Vendible_TPV = True
-                                fGrabar.FDatosGrabaBasicos.Codigo_IVA_Venta = idIvaVenta
-                                If Datos(15) = "S" Then fGrabar.FDatosGrabaBasicos.Es_Peso = True Else fGrabar.FDatosGrabaBasicos.Es_Peso = False
-                                If Datos(16) = "S" Then fGrabar.FDatosGrabaBasicos.Es_Vendible = True Else fGrabar.FDatosGrabaBasicos.Es_Vendible = False
-                                If Datos(17) = "S" Then fGrabar.FDatosGrabaBasicos.Es_Comisionable = True Else fGrabar.FDatosGrabaBasicos.Es_Comisionable = False
-                                fGrabar.FDatosGrabaBasicos.Descripcion_Abreviada = Datos(18)
-                                fGrabar.FDatosGrabaBasicos.Descripcion_Ticket = Datos(19)
-                                fGrabar.FDatosGrabaBasicos.Descripcion_Display = Datos(20)
-                                fGrabar.FDatosGrabaBasicos.Descripcion_Graf_Lin_1 = Datos(21)
-                                fGrabar.FDatosGrabaBasicos.Descripcion_Graf_Lin_2 = Datos(22)
-                                fGrabar.FDatosGrabaBasicos.Descripcion_Graf_Lin_3 = Datos(23)
-                                fGrabar.FDatosGrabaBasicos.Proporcion_Ud_Superior = Decimal.Zero
-                                fGrabar.FDatosGrabaBasicos.Tipo_Envase_Unidad = ""
-                                fGrabar.FDatosGrabaBasicos.Proveedor_Por_Defecto = idProveedor
-                                fGrabar.FDatosGrabaBasicos.Descrip_Etiqueta_1 = Datos(31)
-                                fGrabar.FDatosGrabaBasicos.Descrip_Etiqueta_2 = Datos(32)
-                                fGrabar.FDatosGrabaBasicos.Descrip_Etiqueta_3 = Datos(33)
-                                fGrabar.FDatosGrabaBasicos.Descrip_Etiqueta_4 = Datos(34)
-                                fGrabar.FDatosGrabaBasicos.Descrip_Etiqueta_5 = Datos(35)
-                                fGrabar.FDatosGrabaBasicos.Descrip_Etiqueta_6 = Datos(36)
-                                fGrabar.FDatosGrabaBasicos.Descripcion_Cocina = Datos(2)
-                                fGrabar.FDatosGrabaBasicos.Libre1 = False
-                                fGrabar.FDatosGrabaBasicos.Libre2 = False
-                                fGrabar.FDatosGrabaBasicos.Libre3 = False
-                                fGrabar.FDatosGrabaBasicos.Modelo = Datos(39)
+                                fGrabar.Article.Es_Articulo_Vendible_TPV = True
+                                fGrabar.Article.Codigo_IVA_Venta = idIvaVenta
+                                If Datos(15) = "S" Then fGrabar.Article.Es_Peso = True Else fGrabar.Article.Es_Peso = False
+                                If Datos(16) = "S" Then fGrabar.Article.Es_Vendible = True Else fGrabar.Article.Es_Vendible = False
+                                If Datos(17) = "S" Then fGrabar.Article.Es_Comisionable = True Else fGrabar.Article.Es_Comisionable = False
+                                fGrabar.Article.Descripcion_Abreviada = Datos(18)
+                                fGrabar.Article.Descripcion_Ticket = Datos(19)
+                                fGrabar.Article.Descripcion_Display = Datos(20)
+                                fGrabar.Article.Descripcion_Graf_Lin_1 = Datos(21)
+                                fGrabar.Article.Descripcion_Graf_Lin_2 = Datos(22)
+                                fGrabar.Article.Descripcion_Graf_Lin_3 = Datos(23)
+                                fGrabar.Article.Proporcion_Ud_Superior = Decimal.Zero
+                                fGrabar.Article.Tipo_Envase_Unidad = ""
+                                fGrabar.Article.Proveedor_Por_Defecto = idProveedor
+                                fGrabar.Article.Descrip_Etiqueta_1 = Datos(31)
+                                fGrabar.Article.Descrip_Etiqueta_2 = Datos(32)
+                                fGrabar.Article.Descrip_Etiqueta_3 = Datos(33)
+                                fGrabar.Article.Descrip_Etiqueta_4 = Datos(34)
+                                fGrabar.Article.Descrip_Etiqueta_5 = Datos(35)
+                                fGrabar.Article.Descrip_Etiqueta_6 = Datos(36)
+                                fGrabar.Article.Descripcion_Cocina = Datos(2)
+                                fGrabar.Article.Libre1 = False
+                                fGrabar.Article.Libre2 = False
+                                fGrabar.Article.Libre3 = False
+                                fGrabar.Article.Modelo = Datos(39)
 
                                 ' Temporada, the dimension names and the activation flags are
                                 ' written only for a variant article. For a plain existing article
                                 ' they stay as read.
-                                fGrabar.FDatosGrabaBasicos.Articulo_TyC = EsArticuloTyC
+                                fGrabar.Article.Articulo_TyC = EsArticuloTyC
                                 If EsArticuloTyC Then
-                                    fGrabar.FDatosGrabaBasicos.Temporada = Datos(38)
-                                    fGrabar.FDatosGrabaBasicos.Nombre_DefinicionTyC_1 = Datos(42)
-                                    fGrabar.FDatosGrabaBasicos.Nombre_DefinicionTyC_2 = Datos(43)
-                                    fGrabar.FDatosGrabaBasicos.Nombre_DefinicionTyC_3 = Datos(44)
+                                    fGrabar.Article.Temporada = Datos(38)
+                                    fGrabar.Article.Nombre_DefinicionTyC_1 = Datos(42)
+                                    fGrabar.Article.Nombre_DefinicionTyC_2 = Datos(43)
+                                    fGrabar.Article.Nombre_DefinicionTyC_3 = Datos(44)
                                     ' Dimensions are switched on cumulatively: 2 activates the
                                     ' first and second, and 3 activates all three.
                                     Select Case Datos(40)
                                         Case "1"
-                                            fGrabar.FDatosGrabaBasicos.Activar_DefinicionTyC_1 = True
+                                            fGrabar.Article.Activar_DefinicionTyC_1 = True
                                         Case "2"
-                                            fGrabar.FDatosGrabaBasicos.Activar_DefinicionTyC_1 = True
-                                            fGrabar.FDatosGrabaBasicos.Activar_DefinicionTyC_2 = True
+                                            fGrabar.Article.Activar_DefinicionTyC_1 = True
+                                            fGrabar.Article.Activar_DefinicionTyC_2 = True
                                         Case "3"
-                                            fGrabar.FDatosGrabaBasicos.Activar_DefinicionTyC_1 = True
-                                            fGrabar.FDatosGrabaBasicos.Activar_DefinicionTyC_2 = True
-                                            fGrabar.FDatosGrabaBasicos.Activar_DefinicionTyC_3 = True
+                                            fGrabar.Article.Activar_DefinicionTyC_1 = True
+                                            fGrabar.Article.Activar_DefinicionTyC_2 = True
+                                            fGrabar.Article.Activar_DefinicionTyC_3 = True
                                     End Select
                                 End If
-                                fGrabar.FDatosGrabaBasicos.Aplicar_Precio_PorTyc = AplicarPVP
+                                fGrabar.Article.Aplicar_Precio_PorTyc = AplicarPVP
                                 fGrabar.RellenaNulosCabecera()
                                 ' The next CodigoAlternativoBDP is read once per header, from the
                                 ' highest value in the whole Articulos_TyC table. Each L line then

@@ -34,15 +34,15 @@ Partial Public Class ArticleImporter2
                 LineaFich = "C" & "|"
                 ' Fields are joined with "|". A field value that itself contains "|" shifts every
                 ' later position on the line.
-                LineaFich &= pArticulo.yby.Codigo.ToString & "|"
+                LineaFich &= pArticulo.Article.Codigo.ToString & "|"
                 '2
-                LineaFich &= pArticulo.yby.Descripcion & "|"
+                LineaFich &= pArticulo.Article.Descripcion & "|"
                 '3
-                LineaFich &= pArticulo.yby.CodFamilia & "|"
+                LineaFich &= pArticulo.Article.CodFamilia & "|"
                 '4
-                LineaFich &= pArticulo.yby.CodSubfamilia & "|"
+                LineaFich &= pArticulo.Article.CodSubfamilia & "|"
                 '5
-                Dim De As String = CapaUtil.zDecimales.bDec(pArticulo.yby.UPC, 3)
+                Dim De As String = CapaUtil.zDecimales.bDec(pArticulo.Article.UPC, 3)
                 LineaFich &= De & "|"
                 ' If no VAT row has a code equal to CodIva1, the field falls back to "0,00".
                 Dim Iva1 As String = "0,00"
@@ -59,19 +59,19 @@ Partial Public Class ArticleImporter2
                 '6
                 LineaFich &= Iva1 & "|"
                 '7
-                If pArticulo.yby.Es_Inventariable Then
+                If pArticulo.Article.Es_Inventariable Then
                     LineaFich &= "S|"
                 Else
                     LineaFich &= "N|"
                 End If
                 '8
-                LineaFich &= pArticulo.yby.Cod_Depto_Venta & "|"
+                LineaFich &= pArticulo.Article.Cod_Depto_Venta & "|"
                 '9
-                Dim Pvp1 As String = CapaUtil.zDecimales.bDec(pArticulo.yby.PVP1, 2)
-                Dim Pvp2 As String = CapaUtil.zDecimales.bDec(pArticulo.yby.PVP2, 2)
-                Dim Pvp3 As String = CapaUtil.zDecimales.bDec(pArticulo.yby.PVP3, 2)
-                Dim Pvp4 As String = CapaUtil.zDecimales.bDec(pArticulo.yby.PVP4, 2)
-                Dim Pvp5 As String = CapaUtil.zDecimales.bDec(pArticulo.yby.PVP5, 2)
+                Dim Pvp1 As String = CapaUtil.zDecimales.bDec(pArticulo.Article.PVP1, 2)
+                Dim Pvp2 As String = CapaUtil.zDecimales.bDec(pArticulo.Article.PVP2, 2)
+                Dim Pvp3 As String = CapaUtil.zDecimales.bDec(pArticulo.Article.PVP3, 2)
+                Dim Pvp4 As String = CapaUtil.zDecimales.bDec(pArticulo.Article.PVP4, 2)
+                Dim Pvp5 As String = CapaUtil.zDecimales.bDec(pArticulo.Article.PVP5, 2)
                 LineaFich &= Pvp1 & "|"
                 LineaFich &= Pvp2 & "|"
                 LineaFich &= Pvp3 & "|"
@@ -91,37 +91,37 @@ Partial Public Class ArticleImporter2
                 '13
                 LineaFich &= Iva2 & "|"
                 '14
-                If pArticulo.yby.Es_Peso Then
+                If pArticulo.Article.Es_Peso Then
                     LineaFich &= "S|"
                 Else
                     LineaFich &= "N|"
                 End If
                 '15
-                If pArticulo.yby.Es_Vendible Then
+                If pArticulo.Article.Es_Vendible Then
                     LineaFich &= "S|"
                 Else
                     LineaFich &= "N|"
                 End If
                 '16
-                If pArticulo.yby.Es_Comisionable Then
+                If pArticulo.Article.Es_Comisionable Then
                     LineaFich &= "S|"
                 Else
                     LineaFich &= "N|"
                 End If
                 '17
-                LineaFich &= pArticulo.yby.Descripcion_Abreviada & "|"
+                LineaFich &= pArticulo.Article.Descripcion_Abreviada & "|"
                 '18
-                LineaFich &= pArticulo.yby.Descripcion_Ticket & "|"
+                LineaFich &= pArticulo.Article.Descripcion_Ticket & "|"
                 '19
-                LineaFich &= pArticulo.yby.Descripcion_Display & "|"
+                LineaFich &= pArticulo.Article.Descripcion_Display & "|"
                 '20
-                LineaFich &= pArticulo.yby.Descripcion_Graf_Lin_1 & "|"
+                LineaFich &= pArticulo.Article.Descripcion_Graf_Lin_1 & "|"
                 '21
-                LineaFich &= pArticulo.yby.Descripcion_Graf_Lin_2 & "|"
+                LineaFich &= pArticulo.Article.Descripcion_Graf_Lin_2 & "|"
                 '22
-                LineaFich &= pArticulo.yby.Descripcion_Graf_Lin_3 & "|"
+                LineaFich &= pArticulo.Article.Descripcion_Graf_Lin_3 & "|"
                 '23
-                LineaFich &= pArticulo.yby.Proveedor_Por_Defecto & "|"
+                LineaFich &= pArticulo.Article.Proveedor_Por_Defecto & "|"
 
                 '24
                 'Es_ActualizaPrecios_Rect
@@ -132,68 +132,68 @@ Partial Public Class ArticleImporter2
                 'Es_Modificable_Descrip_Desc
                 LineaFich &= "S|S|S|S|S|S|"
                 '25
-                LineaFich &= pArticulo.yby.Descrip_Etiqueta_1 & "|"
+                LineaFich &= pArticulo.Article.Descrip_Etiqueta_1 & "|"
                 '26
-                LineaFich &= pArticulo.yby.Descrip_Etiqueta_2 & "|"
+                LineaFich &= pArticulo.Article.Descrip_Etiqueta_2 & "|"
                 '27
-                LineaFich &= pArticulo.yby.Descrip_Etiqueta_3 & "|"
+                LineaFich &= pArticulo.Article.Descrip_Etiqueta_3 & "|"
                 '28
-                LineaFich &= pArticulo.yby.Descrip_Etiqueta_4 & "|"
+                LineaFich &= pArticulo.Article.Descrip_Etiqueta_4 & "|"
                 '29
-                LineaFich &= pArticulo.yby.Descrip_Etiqueta_5 & "|"
+                LineaFich &= pArticulo.Article.Descrip_Etiqueta_5 & "|"
                 '30
-                LineaFich &= pArticulo.yby.Descrip_Etiqueta_6 & "|"
+                LineaFich &= pArticulo.Article.Descrip_Etiqueta_6 & "|"
                 '31
                 LineaFich &= "N|"
                 '32
-                LineaFich &= pArticulo.yby.Temporada & "|"
+                LineaFich &= pArticulo.Article.Temporada & "|"
                 '33
-                LineaFich &= pArticulo.yby.Modelo & "|"
+                LineaFich &= pArticulo.Article.Modelo & "|"
                 '34
                 Dim Cuantas As String = "0"
                 ' This records the highest enabled definition number, not how many are enabled.
                 ' With only definitions 1 and 3 active the field is "3".
-                If pArticulo.yby.Activar_DefinicionTyC_1 Then
+                If pArticulo.Article.Activar_DefinicionTyC_1 Then
                     Cuantas = "1"
                 End If
-                If pArticulo.yby.Activar_DefinicionTyC_2 Then
+                If pArticulo.Article.Activar_DefinicionTyC_2 Then
                     Cuantas = "2"
                 End If
-                If pArticulo.yby.Activar_DefinicionTyC_3 Then
+                If pArticulo.Article.Activar_DefinicionTyC_3 Then
                     Cuantas = "3"
                 End If
                 ' This is header position 34, counting the "C" prefix and code together as
                 ' position 1.
                 LineaFich &= Cuantas & "|"
                 '35
-                If pArticulo.yby.Aplicar_Precio_PorTyc Then
+                If pArticulo.Article.Aplicar_Precio_PorTyc Then
                     LineaFich &= "S|"
                 Else
                     LineaFich &= "N|"
                 End If
                 '36
-                If pArticulo.yby.Activar_DefinicionTyC_1 Then
+                If pArticulo.Article.Activar_DefinicionTyC_1 Then
                     ' A disabled definition still writes an empty field, so the header always has
                     ' the same number of pipe-separated positions.
-                    LineaFich &= pArticulo.yby.Nombre_DefinicionTyC_1 & "|"
+                    LineaFich &= pArticulo.Article.Nombre_DefinicionTyC_1 & "|"
                 Else
                     LineaFich &= "|"
                 End If
                 '37
-                If pArticulo.yby.Activar_DefinicionTyC_2 Then
-                    LineaFich &= pArticulo.yby.Nombre_DefinicionTyC_2 & "|"
+                If pArticulo.Article.Activar_DefinicionTyC_2 Then
+                    LineaFich &= pArticulo.Article.Nombre_DefinicionTyC_2 & "|"
                 Else
                     LineaFich &= "|"
                 End If
                 '38
-                If pArticulo.yby.Activar_DefinicionTyC_3 Then
-                    LineaFich &= pArticulo.yby.Nombre_DefinicionTyC_3 & "|"
+                If pArticulo.Article.Activar_DefinicionTyC_3 Then
+                    LineaFich &= pArticulo.Article.Nombre_DefinicionTyC_3 & "|"
                 Else
                     LineaFich &= "|"
                 End If
                 '39
                 Dim Def1 As String = ""
-                If pArticulo.yby.Activar_DefinicionTyC_1 Then
+                If pArticulo.Article.Activar_DefinicionTyC_1 Then
                     ' Values for definition 1 are joined with a backslash in Posicion_Visual
                     ' order. Values S, M and L give "S\M\L".
                     For Each qDef In pArticulo.Lin(7).Select("NumD='1'", "Posicion_Visual")
@@ -208,7 +208,7 @@ Partial Public Class ArticleImporter2
                 LineaFich &= Def1 & "|"
                 '40
                 Dim Def2 As String = ""
-                If pArticulo.yby.Activar_DefinicionTyC_2 Then
+                If pArticulo.Article.Activar_DefinicionTyC_2 Then
                     For Each qDef In pArticulo.Lin(7).Select("NumD='2'", "Posicion_Visual")
                         Def2 = Def2 & qDef.Descripcion & "\"
                     Next
@@ -219,7 +219,7 @@ Partial Public Class ArticleImporter2
                 LineaFich &= Def2 & "|"
                 '41
                 Dim Def3 As String = ""
-                If pArticulo.yby.Activar_DefinicionTyC_3 Then
+                If pArticulo.Article.Activar_DefinicionTyC_3 Then
                     For Each qDef In pArticulo.Lin(7).Select("NumD='3'", "Posicion_Visual")
                         Def3 = Def3 & qDef.Descripcion & "\"
                     Next

@@ -238,16 +238,16 @@ Partial Public Class ArticleImporter2
                 ' earlier one. With definitions 1 and 2 active this gives 2, and every L line must
                 ' then resolve both level 1 and level 2.
                 activoTyc = 0
-                If tump.ArticleRow.Activar_DefinicionTyC_1 Then activoTyc = 1
-                If tump.ArticleRow.Activar_DefinicionTyC_2 Then activoTyc = 2
-                If tump.ArticleRow.Activar_DefinicionTyC_3 Then activoTyc = 3
+                If tump.Article.Activar_DefinicionTyC_1 Then activoTyc = 1
+                If tump.Article.Activar_DefinicionTyC_2 Then activoTyc = 2
+                If tump.Article.Activar_DefinicionTyC_3 Then activoTyc = 3
 
                 solect = 0D
 
                 ' A C line directly followed by a line that is exactly "S" has no L lines. For a
                 ' size/colour article that is rejected, because it would have no breakdown. Only
                 ' the trimmed line "S" matches, so "S;" with a separator does not.
-                If x < t.GetUpperBound(0) AndAlso t(x + 1).Trim = "S" AndAlso tump.ArticleRow.Articulo_TyC Then
+                If x < t.GetUpperBound(0) AndAlso t(x + 1).Trim = "S" AndAlso tump.Article.Articulo_TyC Then
                     If d Then
                         EventLogger.WriteEntry(String.Format(Traduc(15473), x + 1, t(x)))
                     End If

@@ -334,50 +334,50 @@ Partial Public Class ArticleImporter2
                             If Not existe Then
                                 articulo.Nuevo(codArticulo)
 
-                                articulo.Cabecera.Descripcion = campos(1)
-                                articulo.Cabecera.Uds_Escandalladas = 0
-                                articulo.Cabecera.UPC = upc
+                                articulo.Article.Descripcion = campos(1)
+                                articulo.Article.Uds_Escandalladas = 0
+                                articulo.Article.UPC = upc
 
-                                articulo.Cabecera.Cod_Depto_Venta = codDepartamento
-                                articulo.Cabecera.PVP1 = pvp1
-                                articulo.Cabecera.Codigo_IVA_Venta = codIvaVenta
+                                articulo.Article.Cod_Depto_Venta = codDepartamento
+                                articulo.Article.PVP1 = pvp1
+                                articulo.Article.Codigo_IVA_Venta = codIvaVenta
                                 ' The short layout carries no purchase rate, so the sales VAT code
                                 ' is also used for purchases.
-                                articulo.Cabecera.Cod_IVA_Compra = codIvaVenta
-                                articulo.Cabecera.Es_Inventariable = inventariable
-                                articulo.Cabecera.Descripcion_Ticket = campos(1)
-                                articulo.Cabecera.Descripcion_Display = campos(1)
-                                articulo.Cabecera.Descripcion_Cocina = campos(1)
+                                articulo.Article.Cod_IVA_Compra = codIvaVenta
+                                articulo.Article.Es_Inventariable = inventariable
+                                articulo.Article.Descripcion_Ticket = campos(1)
+                                articulo.Article.Descripcion_Display = campos(1)
+                                articulo.Article.Descripcion_Cocina = campos(1)
 
                                 If crearDescrAbrev Then
                                     ' descrAbrev and the graphic lines are declared outside the
                                     ' loop and keep their values from earlier lines.
                                     ResolveSeparator(campos(1), descrAbrev)
-                                    articulo.Cabecera.Descripcion_Abreviada = descrAbrev
+                                    articulo.Article.Descripcion_Abreviada = descrAbrev
                                 End If
                                 If crearDescrGraf Then
                                     ResolveSeparator(campos(1), descrGraf1, descrGraf2, descrGraf3)
-                                    articulo.Cabecera.Descripcion_Graf_Lin_1 = descrGraf1
-                                    articulo.Cabecera.Descripcion_Graf_Lin_2 = descrGraf2
-                                    articulo.Cabecera.Descripcion_Graf_Lin_3 = descrGraf3
+                                    articulo.Article.Descripcion_Graf_Lin_1 = descrGraf1
+                                    articulo.Article.Descripcion_Graf_Lin_2 = descrGraf2
+                                    articulo.Article.Descripcion_Graf_Lin_3 = descrGraf3
                                 End If
 
                                 If articuloTpv Then
-                                    articulo.Cabecera.Es_Articulo_Vendible_TPV = True
+                                    articulo.Article.Es_Articulo_Vendible_TPV = True
                                 Else
-                                    articulo.Cabecera.Es_Articulo_Vendible_TPV = False
+                                    articulo.Article.Es_Articulo_Vendible_TPV = False
                                 End If
 
                                 If precioModificable Then
-                                    articulo.Cabecera.Precio_Modificable = True
+                                    articulo.Article.Precio_Modificable = True
                                 Else
-                                    articulo.Cabecera.Precio_Modificable = False
+                                    articulo.Article.Precio_Modificable = False
                                 End If
 
                                 If vendible Then
-                                    articulo.Cabecera.Es_Vendible = True
+                                    articulo.Article.Es_Vendible = True
                                 Else
-                                    articulo.Cabecera.Es_Vendible = False
+                                    articulo.Article.Es_Vendible = False
                                 End If
 
                                 articulo.RellenaNulosCabecera()
@@ -402,45 +402,45 @@ Partial Public Class ArticleImporter2
                                 ' example PVP2 to PVP5 and Uds_Escandalladas.
                                 articulo.Leer(codArticulo)
 
-                                articulo.Cabecera.Descripcion = campos(1)
-                                articulo.Cabecera.UPC = upc
+                                articulo.Article.Descripcion = campos(1)
+                                articulo.Article.UPC = upc
 
-                                articulo.Cabecera.Cod_Depto_Venta = codDepartamento
-                                articulo.Cabecera.PVP1 = pvp1
-                                articulo.Cabecera.Cod_IVA_Compra = codIvaVenta
-                                articulo.Cabecera.Codigo_IVA_Venta = codIvaVenta
-                                articulo.Cabecera.Es_Inventariable = inventariable
-                                articulo.Cabecera.Descripcion_Ticket = campos(1)
-                                articulo.Cabecera.Descripcion_Display = campos(1)
-                                articulo.Cabecera.Descripcion_Cocina = campos(1)
+                                articulo.Article.Cod_Depto_Venta = codDepartamento
+                                articulo.Article.PVP1 = pvp1
+                                articulo.Article.Cod_IVA_Compra = codIvaVenta
+                                articulo.Article.Codigo_IVA_Venta = codIvaVenta
+                                articulo.Article.Es_Inventariable = inventariable
+                                articulo.Article.Descripcion_Ticket = campos(1)
+                                articulo.Article.Descripcion_Display = campos(1)
+                                articulo.Article.Descripcion_Cocina = campos(1)
 
                                 If crearDescrAbrev Then
                                     ResolveSeparator(campos(1), descrAbrev)
-                                    articulo.Cabecera.Descripcion_Abreviada = descrAbrev
+                                    articulo.Article.Descripcion_Abreviada = descrAbrev
                                 End If
                                 If crearDescrGraf Then
                                     ResolveSeparator(campos(1), descrGraf1, descrGraf2, descrGraf3)
-                                    articulo.Cabecera.Descripcion_Graf_Lin_1 = descrGraf1
-                                    articulo.Cabecera.Descripcion_Graf_Lin_2 = descrGraf2
-                                    articulo.Cabecera.Descripcion_Graf_Lin_3 = descrGraf3
+                                    articulo.Article.Descripcion_Graf_Lin_1 = descrGraf1
+                                    articulo.Article.Descripcion_Graf_Lin_2 = descrGraf2
+                                    articulo.Article.Descripcion_Graf_Lin_3 = descrGraf3
                                 End If
 
                                 If articuloTpv Then
-                                    articulo.Cabecera.Es_Articulo_Vendible_TPV = True
+                                    articulo.Article.Es_Articulo_Vendible_TPV = True
                                 Else
-                                    articulo.Cabecera.Es_Articulo_Vendible_TPV = False
+                                    articulo.Article.Es_Articulo_Vendible_TPV = False
                                 End If
 
                                 If precioModificable Then
-                                    articulo.Cabecera.Precio_Modificable = True
+                                    articulo.Article.Precio_Modificable = True
                                 Else
-                                    articulo.Cabecera.Precio_Modificable = False
+                                    articulo.Article.Precio_Modificable = False
                                 End If
 
                                 If vendible Then
-                                    articulo.Cabecera.Es_Vendible = True
+                                    articulo.Article.Es_Vendible = True
                                 Else
-                                    articulo.Cabecera.Es_Vendible = False
+                                    articulo.Article.Es_Vendible = False
                                 End If
 
                                 errores = articulo.ListaErroresValidacion()
@@ -448,7 +448,7 @@ Partial Public Class ArticleImporter2
                                 ' traceability are never updated from the file. The message is
                                 ' appended to any validation errors, so the line is reported and
                                 ' not saved.
-                                If articulo.Cabecera.Articulo_TyC OrElse articulo.Cabecera.Articulo_Con_Num_Serie OrElse articulo.Cabecera.Articulo_Trazabilidad Then errores &= String.Format(Traduc(7599), numLinea + 1, campos(0))
+                                If articulo.Article.Articulo_TyC OrElse articulo.Article.Articulo_Con_Num_Serie OrElse articulo.Article.Articulo_Trazabilidad Then errores &= String.Format(Traduc(7599), numLinea + 1, campos(0))
                                 If errores.Length > 0 Then
                                     If rapport Then EventLogger.WriteLine(String.Format(Traduc(7598), numLinea + 1, campos(0), errores, lineas(numLinea)))
                                 End If
@@ -955,110 +955,110 @@ Partial Public Class ArticleImporter2
                         If Not (existe) Or (existe And campos(36) = "S") Then
                             If Not existe Then
                                 articulo.Nuevo(codArticulo)
-                                articulo.Cabecera.Descripcion = campos(1)
+                                articulo.Article.Descripcion = campos(1)
 
-                                articulo.Cabecera.CodFamilia = codFamilia
-                                articulo.Cabecera.CodSubfamilia = codSubfamilia
-                                articulo.Cabecera.Uds_Escandalladas = 0
+                                articulo.Article.CodFamilia = codFamilia
+                                articulo.Article.CodSubfamilia = codSubfamilia
+                                articulo.Article.Uds_Escandalladas = 0
 
                                 ' Field 27 decides whether the file's units value is used. With N,
                                 ' a new article gets 0 here and the coefficients row below is not
                                 ' touched.
                                 If campos(27) = "S" Then
-                                    articulo.Cabecera.UPC = upc
+                                    articulo.Article.UPC = upc
                                 Else
-                                    articulo.Cabecera.UPC = 0
+                                    articulo.Article.UPC = 0
                                 End If
-                                articulo.Cabecera.Cod_IVA_Compra = codIvaCompra
+                                articulo.Article.Cod_IVA_Compra = codIvaCompra
 
                                 ' In the full layout field 6 is the inventory flag; the overwrite
                                 ' flag is field 36.
                                 If campos(6) = "S" Then
-                                    articulo.Cabecera.Es_Inventariable = True
+                                    articulo.Article.Es_Inventariable = True
                                 Else
-                                    articulo.Cabecera.Es_Inventariable = False
+                                    articulo.Article.Es_Inventariable = False
                                 End If
 
-                                articulo.Cabecera.Cod_Depto_Venta = codDepartamento
+                                articulo.Article.Cod_Depto_Venta = codDepartamento
 
                                 ' Fields 28 to 32 each say whether the matching price column is
                                 ' taken from the file. With N, a new article gets 0 for that
                                 ' price.
                                 If campos(28) = "S" Then
-                                    articulo.Cabecera.PVP1 = pvp1
+                                    articulo.Article.PVP1 = pvp1
                                 Else
-                                    articulo.Cabecera.PVP1 = 0
+                                    articulo.Article.PVP1 = 0
                                 End If
 
                                 If campos(29) = "S" Then
-                                    articulo.Cabecera.PVP2 = pvp2
+                                    articulo.Article.PVP2 = pvp2
                                 Else
-                                    articulo.Cabecera.PVP2 = 0
+                                    articulo.Article.PVP2 = 0
                                 End If
 
                                 If campos(30) = "S" Then
-                                    articulo.Cabecera.PVP3 = pvp3
+                                    articulo.Article.PVP3 = pvp3
                                 Else
-                                    articulo.Cabecera.PVP3 = 0
+                                    articulo.Article.PVP3 = 0
                                 End If
 
                                 If campos(31) = "S" Then
-                                    articulo.Cabecera.PVP4 = pvp4
+                                    articulo.Article.PVP4 = pvp4
                                 Else
-                                    articulo.Cabecera.PVP4 = 0
+                                    articulo.Article.PVP4 = 0
                                 End If
 
                                 If campos(32) = "S" Then
-                                    articulo.Cabecera.PVP5 = pvp5
+                                    articulo.Article.PVP5 = pvp5
                                 Else
-                                    articulo.Cabecera.PVP5 = 0
+                                    articulo.Article.PVP5 = 0
                                 End If
 
-                                articulo.Cabecera.Codigo_IVA_Venta = codIvaVenta
+                                articulo.Article.Codigo_IVA_Venta = codIvaVenta
 
                                 If campos(15) = "S" Then
-                                    articulo.Cabecera.Es_Peso = True
+                                    articulo.Article.Es_Peso = True
                                 Else
-                                    articulo.Cabecera.Es_Peso = False
+                                    articulo.Article.Es_Peso = False
                                 End If
 
                                 If campos(16) = "S" Then
-                                    articulo.Cabecera.Es_Vendible = True
+                                    articulo.Article.Es_Vendible = True
                                 Else
-                                    articulo.Cabecera.Es_Vendible = False
+                                    articulo.Article.Es_Vendible = False
                                 End If
 
 
                                 If campos(17) = "S" Then
-                                    articulo.Cabecera.Es_Comisionable = True
+                                    articulo.Article.Es_Comisionable = True
                                 Else
-                                    articulo.Cabecera.Es_Comisionable = False
+                                    articulo.Article.Es_Comisionable = False
                                 End If
 
                                 ' These values from the file stand unless the description options
                                 ' below replace them.
-                                articulo.Cabecera.Descripcion_Abreviada = campos(18)
-                                articulo.Cabecera.Descripcion_Ticket = campos(19)
-                                articulo.Cabecera.Descripcion_Display = campos(20)
+                                articulo.Article.Descripcion_Abreviada = campos(18)
+                                articulo.Article.Descripcion_Ticket = campos(19)
+                                articulo.Article.Descripcion_Display = campos(20)
 
-                                articulo.Cabecera.Descripcion_Cocina = campos(1)
+                                articulo.Article.Descripcion_Cocina = campos(1)
 
-                                articulo.Cabecera.Descripcion_Graf_Lin_1 = campos(21)
-                                articulo.Cabecera.Descripcion_Graf_Lin_2 = campos(22)
-                                articulo.Cabecera.Descripcion_Graf_Lin_3 = campos(23)
+                                articulo.Article.Descripcion_Graf_Lin_1 = campos(21)
+                                articulo.Article.Descripcion_Graf_Lin_2 = campos(22)
+                                articulo.Article.Descripcion_Graf_Lin_3 = campos(23)
 
-                                articulo.Cabecera.Proporcion_Ud_Superior = proporcion
-                                articulo.Cabecera.Tipo_Envase_Unidad = campos(25)
+                                articulo.Article.Proporcion_Ud_Superior = proporcion
+                                articulo.Article.Tipo_Envase_Unidad = campos(25)
 
-                                articulo.Cabecera.Proveedor_Por_Defecto = codProveedor
+                                articulo.Article.Proveedor_Por_Defecto = codProveedor
 
-                                articulo.Cabecera.Descrip_Etiqueta_1 = campos(33)
-                                articulo.Cabecera.Descrip_Etiqueta_2 = campos(34)
-                                articulo.Cabecera.Descrip_Etiqueta_3 = campos(35)
-                                articulo.Cabecera.Descripcion_Cocina = campos(1)
-                                articulo.Cabecera.Libre1 = False
-                                articulo.Cabecera.Libre2 = False
-                                articulo.Cabecera.Libre3 = False
+                                articulo.Article.Descrip_Etiqueta_1 = campos(33)
+                                articulo.Article.Descrip_Etiqueta_2 = campos(34)
+                                articulo.Article.Descrip_Etiqueta_3 = campos(35)
+                                articulo.Article.Descripcion_Cocina = campos(1)
+                                articulo.Article.Libre1 = False
+                                articulo.Article.Libre2 = False
+                                articulo.Article.Libre3 = False
 
                                 ' These options run after the file's own short and graphic
                                 ' descriptions have been assigned. When enabled, they replace
@@ -1066,26 +1066,26 @@ Partial Public Class ArticleImporter2
                                 ' description.
                                 If crearDescrAbrev Then
                                     ResolveSeparator(campos(1), descrAbrev)
-                                    articulo.Cabecera.Descripcion_Abreviada = descrAbrev
+                                    articulo.Article.Descripcion_Abreviada = descrAbrev
                                 End If
                                 If crearDescrGraf Then
                                     ResolveSeparator(campos(1), descrGraf1, descrGraf2, descrGraf3)
-                                    articulo.Cabecera.Descripcion_Graf_Lin_1 = descrGraf1
-                                    articulo.Cabecera.Descripcion_Graf_Lin_2 = descrGraf2
-                                    articulo.Cabecera.Descripcion_Graf_Lin_3 = descrGraf3
+                                    articulo.Article.Descripcion_Graf_Lin_1 = descrGraf1
+                                    articulo.Article.Descripcion_Graf_Lin_2 = descrGraf2
+                                    articulo.Article.Descripcion_Graf_Lin_3 = descrGraf3
                                 End If
 
                                 If articuloTpv Then
-                                    articulo.Cabecera.Es_Articulo_Vendible_TPV = True
+                                    articulo.Article.Es_Articulo_Vendible_TPV = True
                                 Else
-                                    articulo.Cabecera.Es_Articulo_Vendible_TPV = False
+                                    articulo.Article.Es_Articulo_Vendible_TPV = False
                                 End If
 
 
                                 If precioModificable Then
-                                    articulo.Cabecera.Precio_Modificable = True
+                                    articulo.Article.Precio_Modificable = True
                                 Else
-                                    articulo.Cabecera.Precio_Modificable = False
+                                    articulo.Article.Precio_Modificable = False
                                 End If
 
 
@@ -1093,7 +1093,7 @@ Partial Public Class ArticleImporter2
                                 ' With it off, the value from field 16 set above stays. It must
                                 ' come after that assignment or the file would override it.
                                 If vendible Then
-                                    articulo.Cabecera.Es_Vendible = True
+                                    articulo.Article.Es_Vendible = True
                                 End If
 
                                 articulo.RellenaNulosCabecera()
@@ -1111,118 +1111,118 @@ Partial Public Class ArticleImporter2
                                 End If
                             Else
                                 articulo.Leer(codArticulo)
-                                articulo.Cabecera.Descripcion = campos(1)
+                                articulo.Article.Descripcion = campos(1)
 
-                                articulo.Cabecera.CodFamilia = codFamilia
-                                articulo.Cabecera.CodSubfamilia = codSubfamilia
+                                articulo.Article.CodFamilia = codFamilia
+                                articulo.Article.CodSubfamilia = codSubfamilia
 
                                 ' With field 27 set to N, the stored UPC is left as it is.
                                 If campos(27) = "S" Then
-                                    articulo.Cabecera.UPC = upc
+                                    articulo.Article.UPC = upc
                                 End If
-                                articulo.Cabecera.Cod_IVA_Compra = codIvaCompra
+                                articulo.Article.Cod_IVA_Compra = codIvaCompra
 
                                 If campos(6) = "S" Then
-                                    articulo.Cabecera.Es_Inventariable = True
+                                    articulo.Article.Es_Inventariable = True
                                 Else
-                                    articulo.Cabecera.Es_Inventariable = False
+                                    articulo.Article.Es_Inventariable = False
                                 End If
 
-                                articulo.Cabecera.Cod_Depto_Venta = codDepartamento
+                                articulo.Article.Cod_Depto_Venta = codDepartamento
 
                                 ' On update an N flag leaves the stored price unchanged, whereas
                                 ' on creation it sets the price to 0.
                                 If campos(28) = "S" Then
-                                    articulo.Cabecera.PVP1 = pvp1
+                                    articulo.Article.PVP1 = pvp1
                                 End If
 
                                 If campos(29) = "S" Then
-                                    articulo.Cabecera.PVP2 = pvp2
+                                    articulo.Article.PVP2 = pvp2
                                 End If
 
                                 If campos(30) = "S" Then
-                                    articulo.Cabecera.PVP3 = pvp3
+                                    articulo.Article.PVP3 = pvp3
                                 End If
 
                                 If campos(31) = "S" Then
-                                    articulo.Cabecera.PVP4 = pvp4
+                                    articulo.Article.PVP4 = pvp4
                                 End If
 
                                 If campos(32) = "S" Then
-                                    articulo.Cabecera.PVP5 = pvp5
+                                    articulo.Article.PVP5 = pvp5
                                 End If
 
-                                articulo.Cabecera.Codigo_IVA_Venta = codIvaVenta
+                                articulo.Article.Codigo_IVA_Venta = codIvaVenta
 
                                 If campos(15) = "S" Then
-                                    articulo.Cabecera.Es_Peso = True
+                                    articulo.Article.Es_Peso = True
                                 Else
-                                    articulo.Cabecera.Es_Peso = False
+                                    articulo.Article.Es_Peso = False
                                 End If
 
                                 If campos(16) = "S" Then
-                                    articulo.Cabecera.Es_Vendible = True
+                                    articulo.Article.Es_Vendible = True
                                 Else
-                                    articulo.Cabecera.Es_Vendible = False
+                                    articulo.Article.Es_Vendible = False
                                 End If
 
 
                                 If campos(17) = "S" Then
-                                    articulo.Cabecera.Es_Comisionable = True
+                                    articulo.Article.Es_Comisionable = True
                                 Else
-                                    articulo.Cabecera.Es_Comisionable = False
+                                    articulo.Article.Es_Comisionable = False
                                 End If
 
-                                articulo.Cabecera.Descripcion_Abreviada = campos(18)
-                                articulo.Cabecera.Descripcion_Ticket = campos(19)
-                                articulo.Cabecera.Descripcion_Display = campos(20)
-                                articulo.Cabecera.Descripcion_Cocina = campos(1)
-                                articulo.Cabecera.Descripcion_Graf_Lin_1 = campos(21)
-                                articulo.Cabecera.Descripcion_Graf_Lin_2 = campos(22)
-                                articulo.Cabecera.Descripcion_Graf_Lin_3 = campos(23)
+                                articulo.Article.Descripcion_Abreviada = campos(18)
+                                articulo.Article.Descripcion_Ticket = campos(19)
+                                articulo.Article.Descripcion_Display = campos(20)
+                                articulo.Article.Descripcion_Cocina = campos(1)
+                                articulo.Article.Descripcion_Graf_Lin_1 = campos(21)
+                                articulo.Article.Descripcion_Graf_Lin_2 = campos(22)
+                                articulo.Article.Descripcion_Graf_Lin_3 = campos(23)
 
-                                articulo.Cabecera.Proporcion_Ud_Superior = proporcion
-                                articulo.Cabecera.Tipo_Envase_Unidad = campos(25)
+                                articulo.Article.Proporcion_Ud_Superior = proporcion
+                                articulo.Article.Tipo_Envase_Unidad = campos(25)
 
-                                articulo.Cabecera.Proveedor_Por_Defecto = codProveedor
+                                articulo.Article.Proveedor_Por_Defecto = codProveedor
 
-                                articulo.Cabecera.Descrip_Etiqueta_1 = campos(33)
-                                articulo.Cabecera.Descrip_Etiqueta_2 = campos(34)
-                                articulo.Cabecera.Descrip_Etiqueta_3 = campos(35)
-                                articulo.Cabecera.Descripcion_Cocina = campos(1)
-                                articulo.Cabecera.Libre1 = False
-                                articulo.Cabecera.Libre2 = False
-                                articulo.Cabecera.Libre3 = False
+                                articulo.Article.Descrip_Etiqueta_1 = campos(33)
+                                articulo.Article.Descrip_Etiqueta_2 = campos(34)
+                                articulo.Article.Descrip_Etiqueta_3 = campos(35)
+                                articulo.Article.Descripcion_Cocina = campos(1)
+                                articulo.Article.Libre1 = False
+                                articulo.Article.Libre2 = False
+                                articulo.Article.Libre3 = False
 
                                 If crearDescrAbrev Then
                                     ResolveSeparator(campos(1), descrAbrev)
-                                    articulo.Cabecera.Descripcion_Abreviada = descrAbrev
+                                    articulo.Article.Descripcion_Abreviada = descrAbrev
                                 End If
                                 If crearDescrGraf Then
                                     ResolveSeparator(campos(1), descrGraf1, descrGraf2, descrGraf3)
-                                    articulo.Cabecera.Descripcion_Graf_Lin_1 = descrGraf1
-                                    articulo.Cabecera.Descripcion_Graf_Lin_2 = descrGraf2
-                                    articulo.Cabecera.Descripcion_Graf_Lin_3 = descrGraf3
+                                    articulo.Article.Descripcion_Graf_Lin_1 = descrGraf1
+                                    articulo.Article.Descripcion_Graf_Lin_2 = descrGraf2
+                                    articulo.Article.Descripcion_Graf_Lin_3 = descrGraf3
                                 End If
                                 If articuloTpv Then
-                                    articulo.Cabecera.Es_Articulo_Vendible_TPV = True
+                                    articulo.Article.Es_Articulo_Vendible_TPV = True
                                 Else
-                                    articulo.Cabecera.Es_Articulo_Vendible_TPV = False
+                                    articulo.Article.Es_Articulo_Vendible_TPV = False
                                 End If
 
 
                                 If precioModificable Then
-                                    articulo.Cabecera.Precio_Modificable = True
+                                    articulo.Article.Precio_Modificable = True
                                 Else
-                                    articulo.Cabecera.Precio_Modificable = False
+                                    articulo.Article.Precio_Modificable = False
                                 End If
 
 
                                 If vendible Then
-                                    articulo.Cabecera.Es_Vendible = True
+                                    articulo.Article.Es_Vendible = True
                                 End If
                                 errores = articulo.ListaErroresValidacion()
-                                If articulo.Cabecera.Articulo_TyC OrElse articulo.Cabecera.Articulo_Con_Num_Serie OrElse articulo.Cabecera.Articulo_Trazabilidad Then errores &= String.Format(Traduc(7599), numLinea + 1, campos(0))
+                                If articulo.Article.Articulo_TyC OrElse articulo.Article.Articulo_Con_Num_Serie OrElse articulo.Article.Articulo_Trazabilidad Then errores &= String.Format(Traduc(7599), numLinea + 1, campos(0))
 
                                 ' Any validation error or blocking flag rejects the update, and
                                 ' the report entry includes the error text.

@@ -143,51 +143,51 @@ Partial Public Class ArticleImporter3
 
         MiArticulo.Nuevo(Origen.CampoCodigo(1))
 
-        MiArticulo.Articulo.Descripcion = Origen.CampoString(2)
+        MiArticulo.Article.Descripcion = Origen.CampoString(2)
         ' An empty source description is replaced by a translated generic text. The second pass
         ' uses a fixed Spanish text instead.
-        If MiArticulo.Articulo.Descripcion = "" Then MiArticulo.Articulo.Descripcion = Traducs.Traducs.Traduc(11956)
-        MiArticulo.Articulo.CodFamilia = Origen.CampoCodigo(3)
-        MiArticulo.Articulo.CodSubfamilia = Origen.CampoCodigo(4)
-        MiArticulo.Articulo.Es_Inventariable = Origen.CampoLogico(24)
-        MiArticulo.Articulo.Cod_IVA_Compra = Origen.CampoCodigo(19)
+        If MiArticulo.Article.Descripcion = "" Then MiArticulo.Article.Descripcion = Traducs.Traducs.Traduc(11956)
+        MiArticulo.Article.CodFamilia = Origen.CampoCodigo(3)
+        MiArticulo.Article.CodSubfamilia = Origen.CampoCodigo(4)
+        MiArticulo.Article.Es_Inventariable = Origen.CampoLogico(24)
+        MiArticulo.Article.Cod_IVA_Compra = Origen.CampoCodigo(19)
         ' Stock and cost figures are not carried over. Every article starts with zero units, zero
         ' amounts, and a PMC and UPC of 0.
-        MiArticulo.Articulo.Uds_Iniciales = 0
-        MiArticulo.Articulo.Importe_Inicial = 0
-        MiArticulo.Articulo.Uds_Compra = 0
-        MiArticulo.Articulo.Importe_Compra = 0
-        MiArticulo.Articulo.PMC = 0
-        MiArticulo.Articulo.UPC = 0
-        MiArticulo.Articulo.Proveedor_Por_Defecto = Origen.CampoCodigo(135)
-        MiArticulo.Articulo.Tipo_Envase_Unidad = Origen.CampoString(139)
-        MiArticulo.Articulo.Uds_Por_Caja = Origen.CampoDecimal(35)
-        MiArticulo.Articulo.Precio_Por_Caja = 0
-        MiArticulo.Articulo.Emitir_Etiqueta = Origen.CampoLogico(37)
-        MiArticulo.Articulo.Descrip_Etiqueta_1 = Origen.CampoString(123)
-        MiArticulo.Articulo.Proporcion_Ud_Superior = Origen.CampoDecimal(140)
-        MiArticulo.Articulo.Precio_Venta_Ud_Superior = Origen.CampoDecimal(141)
-        MiArticulo.Articulo.Es_Escandallado = Origen.CampoLogico(8)
+        MiArticulo.Article.Uds_Iniciales = 0
+        MiArticulo.Article.Importe_Inicial = 0
+        MiArticulo.Article.Uds_Compra = 0
+        MiArticulo.Article.Importe_Compra = 0
+        MiArticulo.Article.PMC = 0
+        MiArticulo.Article.UPC = 0
+        MiArticulo.Article.Proveedor_Por_Defecto = Origen.CampoCodigo(135)
+        MiArticulo.Article.Tipo_Envase_Unidad = Origen.CampoString(139)
+        MiArticulo.Article.Uds_Por_Caja = Origen.CampoDecimal(35)
+        MiArticulo.Article.Precio_Por_Caja = 0
+        MiArticulo.Article.Emitir_Etiqueta = Origen.CampoLogico(37)
+        MiArticulo.Article.Descrip_Etiqueta_1 = Origen.CampoString(123)
+        MiArticulo.Article.Proporcion_Ud_Superior = Origen.CampoDecimal(140)
+        MiArticulo.Article.Precio_Venta_Ud_Superior = Origen.CampoDecimal(141)
+        MiArticulo.Article.Es_Escandallado = Origen.CampoLogico(8)
 
         ' Articles in this pass always get recipe type 1. The second pass chooses between types 2
         ' and 3 from the recipe rows.
-        MiArticulo.Articulo.Tipo_Escandallo = 1
-        MiArticulo.Articulo.Uds_Escandalladas = Origen.CampoDecimal(9)
-        MiArticulo.Articulo.Total_Escandallo_A_PMC = Origen.CampoDecimal(10)
-        MiArticulo.Articulo.Total_Escandallo_A_UPC = Origen.CampoDecimal(11)
+        MiArticulo.Article.Tipo_Escandallo = 1
+        MiArticulo.Article.Uds_Escandalladas = Origen.CampoDecimal(9)
+        MiArticulo.Article.Total_Escandallo_A_PMC = Origen.CampoDecimal(10)
+        MiArticulo.Article.Total_Escandallo_A_UPC = Origen.CampoDecimal(11)
 
-        MiArticulo.Articulo.Cambiar_PVP_Entrar_AlbaC = Origen.CampoLogico(142)
-        MiArticulo.Articulo.Por_Increm_Precio_1 = Origen.CampoDecimal(143)
-        MiArticulo.Articulo.Por_Increm_Precio_2 = Origen.CampoDecimal(144)
-        MiArticulo.Articulo.Por_Increm_Precio_3 = Origen.CampoDecimal(145)
-        MiArticulo.Articulo.Por_Increm_Precio_4 = Origen.CampoDecimal(146)
-        MiArticulo.Articulo.Por_Increm_Precio_5 = Origen.CampoDecimal(147)
-        MiArticulo.Articulo.Tipo_Redondeo = Origen.CampoDecimal(148)
-        MiArticulo.Articulo.Multiplo_Redondeo = Origen.CampoDecimal(149)
-        MiArticulo.Articulo.No_Dto_Compra_Calculo_Coste = Origen.CampoLogico(152)
-        MiArticulo.Articulo.Cambiar_Precio_Si_Result_Mayor_Actual = Origen.CampoLogico(153)
-        MiArticulo.Articulo.Es_Coeficientes = False
-        MiArticulo.Articulo.Cod_Depto_Venta = Origen.CampoCodigo(40)
+        MiArticulo.Article.Cambiar_PVP_Entrar_AlbaC = Origen.CampoLogico(142)
+        MiArticulo.Article.Por_Increm_Precio_1 = Origen.CampoDecimal(143)
+        MiArticulo.Article.Por_Increm_Precio_2 = Origen.CampoDecimal(144)
+        MiArticulo.Article.Por_Increm_Precio_3 = Origen.CampoDecimal(145)
+        MiArticulo.Article.Por_Increm_Precio_4 = Origen.CampoDecimal(146)
+        MiArticulo.Article.Por_Increm_Precio_5 = Origen.CampoDecimal(147)
+        MiArticulo.Article.Tipo_Redondeo = Origen.CampoDecimal(148)
+        MiArticulo.Article.Multiplo_Redondeo = Origen.CampoDecimal(149)
+        MiArticulo.Article.No_Dto_Compra_Calculo_Coste = Origen.CampoLogico(152)
+        MiArticulo.Article.Cambiar_Precio_Si_Result_Mayor_Actual = Origen.CampoLogico(153)
+        MiArticulo.Article.Es_Coeficientes = False
+        MiArticulo.Article.Cod_Depto_Venta = Origen.CampoCodigo(40)
 
         ' Only a non-empty name gets the RutaAuxWeb prefix. An article with no image therefore
         ' keeps an empty Ruta_Grafico rather than the bare prefix.
@@ -200,177 +200,177 @@ Partial Public Class ArticleImporter3
         Catch ex As Exception
           NombreImagen = ""
         End Try
-        MiArticulo.Articulo.Ruta_Grafico = NombreImagen
+        MiArticulo.Article.Ruta_Grafico = NombreImagen
 
-        MiArticulo.Articulo.Descripcion_Abreviada = Origen.CampoString(42)
-        MiArticulo.Articulo.Descripcion_Ticket = Origen.CampoString(43)
-        MiArticulo.Articulo.Descripcion_Display = Origen.CampoString(44)
-        MiArticulo.Articulo.Descripcion_Graf_Lin_1 = Origen.CampoString(45)
-        MiArticulo.Articulo.Descripcion_Graf_Lin_2 = Origen.CampoString(46)
+        MiArticulo.Article.Descripcion_Abreviada = Origen.CampoString(42)
+        MiArticulo.Article.Descripcion_Ticket = Origen.CampoString(43)
+        MiArticulo.Article.Descripcion_Display = Origen.CampoString(44)
+        MiArticulo.Article.Descripcion_Graf_Lin_1 = Origen.CampoString(45)
+        MiArticulo.Article.Descripcion_Graf_Lin_2 = Origen.CampoString(46)
         ' Columns 137 and 138 must hold numeric text. CInt raises an exception on anything else,
         ' and nothing in this method catches it.
-        MiArticulo.Articulo.Color_Fondo = CInt(Origen.CampoString(137))
-        MiArticulo.Articulo.Color_Letra = CInt(Origen.CampoString(138))
-        MiArticulo.Articulo.Codigo_IVA_Venta = Origen.CampoCodigo(67)
+        MiArticulo.Article.Color_Fondo = CInt(Origen.CampoString(137))
+        MiArticulo.Article.Color_Letra = CInt(Origen.CampoString(138))
+        MiArticulo.Article.Codigo_IVA_Venta = Origen.CampoCodigo(67)
         ' Every "0" character is removed from the text of the decimal, not only a zero value. A
         ' zero with no decimals becomes "", 2 stays "2", and 10 becomes "1".
-        MiArticulo.Articulo.Impresora_Aux = Origen.CampoDecimal(130).ToString.Replace("0", "")
-        MiArticulo.Articulo.Es_Vendible = Origen.CampoLogico(70)
-        MiArticulo.Articulo.Es_Descripcion_Libre = Origen.CampoLogico(131)
-        MiArticulo.Articulo.Es_Confirmacion_Precio = False
-        MiArticulo.Articulo.Es_Peso = Origen.CampoLogico(69)
-        MiArticulo.Articulo.Es_Comisionable = Origen.CampoLogico(71)
-        MiArticulo.Articulo.Es_Articulo_Dos_Por_Uno = Origen.CampoLogico(80)
-        MiArticulo.Articulo.Es_No_Imprimir_Ticket_Si_Cero = Origen.CampoLogico(150)
-        MiArticulo.Articulo.Es_No_Avisar_Si_Precio_O_Uds_Cero = Origen.CampoLogico(38)
-        MiArticulo.Articulo.Es_Avisar_Modific_Precio_Peso = Origen.CampoLogico(220)
-        MiArticulo.Articulo.PVP1 = Origen.CampoDecimal(47)
-        MiArticulo.Articulo.PVP2 = Origen.CampoDecimal(48)
-        MiArticulo.Articulo.PVP3 = Origen.CampoDecimal(49)
-        MiArticulo.Articulo.PVP4 = Origen.CampoDecimal(50)
-        MiArticulo.Articulo.PVP5 = Origen.CampoDecimal(51)
+        MiArticulo.Article.Impresora_Aux = Origen.CampoDecimal(130).ToString.Replace("0", "")
+        MiArticulo.Article.Es_Vendible = Origen.CampoLogico(70)
+        MiArticulo.Article.Es_Descripcion_Libre = Origen.CampoLogico(131)
+        MiArticulo.Article.Es_Confirmacion_Precio = False
+        MiArticulo.Article.Es_Peso = Origen.CampoLogico(69)
+        MiArticulo.Article.Es_Comisionable = Origen.CampoLogico(71)
+        MiArticulo.Article.Es_Articulo_Dos_Por_Uno = Origen.CampoLogico(80)
+        MiArticulo.Article.Es_No_Imprimir_Ticket_Si_Cero = Origen.CampoLogico(150)
+        MiArticulo.Article.Es_No_Avisar_Si_Precio_O_Uds_Cero = Origen.CampoLogico(38)
+        MiArticulo.Article.Es_Avisar_Modific_Precio_Peso = Origen.CampoLogico(220)
+        MiArticulo.Article.PVP1 = Origen.CampoDecimal(47)
+        MiArticulo.Article.PVP2 = Origen.CampoDecimal(48)
+        MiArticulo.Article.PVP3 = Origen.CampoDecimal(49)
+        MiArticulo.Article.PVP4 = Origen.CampoDecimal(50)
+        MiArticulo.Article.PVP5 = Origen.CampoDecimal(51)
 
-        MiArticulo.Articulo.Dto1 = Origen.CampoDecimal(52)
-        MiArticulo.Articulo.Dto2 = Origen.CampoDecimal(53)
-        MiArticulo.Articulo.Dto3 = Origen.CampoDecimal(54)
-        MiArticulo.Articulo.Dto4 = Origen.CampoDecimal(55)
-        MiArticulo.Articulo.Dto5 = Origen.CampoDecimal(56)
-        MiArticulo.Articulo.AplicarDtosDelArticuloEn_Combinados = False
-        MiArticulo.Articulo.AplicarDtosDelArticuloEn_Proporciones = False
-        MiArticulo.Articulo.AplicarDtosDelArticuloEn_Tyc = False
-        MiArticulo.Articulo.Por_Comision1 = Origen.CampoDecimal(72)
-        MiArticulo.Articulo.Por_Comision2 = Origen.CampoDecimal(73)
-        MiArticulo.Articulo.Por_Comision3 = Origen.CampoDecimal(74)
-        MiArticulo.Articulo.Por_Comision4 = Origen.CampoDecimal(75)
-        MiArticulo.Articulo.Por_Comision5 = Origen.CampoDecimal(76)
-        MiArticulo.Articulo.Descripcion_Proporcion_1 = Origen.CampoString(202)
-        MiArticulo.Articulo.Es_Activar_Proporcion_2 = Origen.CampoLogico(82)
-        MiArticulo.Articulo.Es_Activar_Proporcion_3 = Origen.CampoLogico(90)
-        MiArticulo.Articulo.Es_Activar_Proporcion_4 = Origen.CampoLogico(154)
-        MiArticulo.Articulo.Es_Activar_Proporcion_5 = Origen.CampoLogico(162)
-        MiArticulo.Articulo.Es_Activar_Proporcion_6 = Origen.CampoLogico(170)
-        MiArticulo.Articulo.Es_Activar_Proporcion_7 = Origen.CampoLogico(178)
-        MiArticulo.Articulo.Es_Activar_Proporcion_8 = Origen.CampoLogico(186)
-        MiArticulo.Articulo.Es_Activar_Proporcion_9 = Origen.CampoLogico(194)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_2 = Origen.CampoDecimal(89)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_3 = Origen.CampoDecimal(97)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_4 = Origen.CampoDecimal(161)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_5 = Origen.CampoDecimal(169)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_6 = Origen.CampoDecimal(177)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_7 = Origen.CampoDecimal(185)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_8 = Origen.CampoDecimal(193)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_9 = Origen.CampoDecimal(201)
-        MiArticulo.Articulo.Descripcion_Proporcion_2 = Origen.CampoString(83)
-        MiArticulo.Articulo.Descripcion_Proporcion_3 = Origen.CampoString(91)
-        MiArticulo.Articulo.Descripcion_Proporcion_4 = Origen.CampoString(155)
-        MiArticulo.Articulo.Descripcion_Proporcion_5 = Origen.CampoString(163)
-        MiArticulo.Articulo.Descripcion_Proporcion_6 = Origen.CampoString(171)
-        MiArticulo.Articulo.Descripcion_Proporcion_7 = Origen.CampoString(179)
-        MiArticulo.Articulo.Descripcion_Proporcion_8 = Origen.CampoString(187)
-        MiArticulo.Articulo.Descripcion_Proporcion_9 = Origen.CampoString(195)
-        MiArticulo.Articulo.PVP1_Proporcion_2 = Origen.CampoDecimal(84)
-        MiArticulo.Articulo.PVP1_Proporcion_3 = Origen.CampoDecimal(92)
-        MiArticulo.Articulo.PVP1_Proporcion_4 = Origen.CampoDecimal(156)
-        MiArticulo.Articulo.PVP1_Proporcion_5 = Origen.CampoDecimal(164)
-        MiArticulo.Articulo.PVP1_Proporcion_6 = Origen.CampoDecimal(172)
-        MiArticulo.Articulo.PVP1_Proporcion_7 = Origen.CampoDecimal(180)
-        MiArticulo.Articulo.PVP1_Proporcion_8 = Origen.CampoDecimal(188)
-        MiArticulo.Articulo.PVP1_Proporcion_9 = Origen.CampoDecimal(196)
-        MiArticulo.Articulo.PVP2_Proporcion_2 = Origen.CampoDecimal(85)
-        MiArticulo.Articulo.PVP2_Proporcion_3 = Origen.CampoDecimal(93)
-        MiArticulo.Articulo.PVP2_Proporcion_4 = Origen.CampoDecimal(157)
-        MiArticulo.Articulo.PVP2_Proporcion_5 = Origen.CampoDecimal(165)
-        MiArticulo.Articulo.PVP2_Proporcion_6 = Origen.CampoDecimal(173)
-        MiArticulo.Articulo.PVP2_Proporcion_7 = Origen.CampoDecimal(181)
-        MiArticulo.Articulo.PVP2_Proporcion_8 = Origen.CampoDecimal(189)
-        MiArticulo.Articulo.PVP2_Proporcion_9 = Origen.CampoDecimal(197)
-        MiArticulo.Articulo.PVP3_Proporcion_2 = Origen.CampoDecimal(86)
-        MiArticulo.Articulo.PVP3_Proporcion_3 = Origen.CampoDecimal(94)
-        MiArticulo.Articulo.PVP3_Proporcion_4 = Origen.CampoDecimal(158)
-        MiArticulo.Articulo.PVP3_Proporcion_5 = Origen.CampoDecimal(166)
-        MiArticulo.Articulo.PVP3_Proporcion_6 = Origen.CampoDecimal(174)
-        MiArticulo.Articulo.PVP3_Proporcion_7 = Origen.CampoDecimal(182)
-        MiArticulo.Articulo.PVP3_Proporcion_8 = Origen.CampoDecimal(190)
-        MiArticulo.Articulo.PVP3_Proporcion_9 = Origen.CampoDecimal(198)
-        MiArticulo.Articulo.PVP4_Proporcion_2 = Origen.CampoDecimal(87)
-        MiArticulo.Articulo.PVP4_Proporcion_3 = Origen.CampoDecimal(95)
-        MiArticulo.Articulo.PVP4_Proporcion_4 = Origen.CampoDecimal(159)
-        MiArticulo.Articulo.PVP4_Proporcion_5 = Origen.CampoDecimal(167)
-        MiArticulo.Articulo.PVP4_Proporcion_6 = Origen.CampoDecimal(175)
-        MiArticulo.Articulo.PVP4_Proporcion_7 = Origen.CampoDecimal(183)
-        MiArticulo.Articulo.PVP4_Proporcion_8 = Origen.CampoDecimal(191)
-        MiArticulo.Articulo.PVP4_Proporcion_9 = Origen.CampoDecimal(199)
-        MiArticulo.Articulo.PVP5_Proporcion_2 = Origen.CampoDecimal(88)
-        MiArticulo.Articulo.PVP5_Proporcion_3 = Origen.CampoDecimal(96)
-        MiArticulo.Articulo.PVP5_Proporcion_4 = Origen.CampoDecimal(160)
-        MiArticulo.Articulo.PVP5_Proporcion_5 = Origen.CampoDecimal(168)
-        MiArticulo.Articulo.PVP5_Proporcion_6 = Origen.CampoDecimal(176)
-        MiArticulo.Articulo.PVP5_Proporcion_7 = Origen.CampoDecimal(184)
-        MiArticulo.Articulo.PVP5_Proporcion_8 = Origen.CampoDecimal(192)
-        MiArticulo.Articulo.PVP5_Proporcion_9 = Origen.CampoDecimal(200)
-        MiArticulo.Articulo.Codigo_Perfil_Comentario = 1
-        MiArticulo.Articulo.PerfilComentarios_Jalsavelnda = 0
-        MiArticulo.Articulo.Articulo_Con_Alergias = False
-        MiArticulo.Articulo.Descripcion_Ampliada = ""
-        MiArticulo.Articulo.Descripcion_Adicional = ""
-        MiArticulo.Articulo.PerfilComentarios_SyleNex = 0
-        MiArticulo.Articulo.RutaGrafico_SyleNex = ""
-        MiArticulo.Articulo.Es_Combinable = Origen.CampoLogico(68)
-        MiArticulo.Articulo.Precio_Base_Combinado_1 = Origen.CampoDecimal(57)
-        MiArticulo.Articulo.Precio_Base_Combinado_2 = Origen.CampoDecimal(58)
-        MiArticulo.Articulo.Precio_Base_Combinado_3 = Origen.CampoDecimal(59)
-        MiArticulo.Articulo.Precio_Base_Combinado_4 = Origen.CampoDecimal(60)
-        MiArticulo.Articulo.Precio_Base_Combinado_5 = Origen.CampoDecimal(61)
-        MiArticulo.Articulo.Precio_Aux_Combinado_1 = Origen.CampoDecimal(62)
-        MiArticulo.Articulo.Precio_Aux_Combinado_2 = Origen.CampoDecimal(63)
-        MiArticulo.Articulo.Precio_Aux_Combinado_3 = Origen.CampoDecimal(64)
-        MiArticulo.Articulo.Precio_Aux_Combinado_4 = Origen.CampoDecimal(65)
-        MiArticulo.Articulo.Precio_Aux_Combinado_5 = Origen.CampoDecimal(66)
-        MiArticulo.Articulo.Es_Activar_Siempre_Combinado = Origen.CampoLogico(151)
-        MiArticulo.Articulo.Obligatoriedad_Combinado = Origen.CampoDecimal(136)
+        MiArticulo.Article.Dto1 = Origen.CampoDecimal(52)
+        MiArticulo.Article.Dto2 = Origen.CampoDecimal(53)
+        MiArticulo.Article.Dto3 = Origen.CampoDecimal(54)
+        MiArticulo.Article.Dto4 = Origen.CampoDecimal(55)
+        MiArticulo.Article.Dto5 = Origen.CampoDecimal(56)
+        MiArticulo.Article.AplicarDtosDelArticuloEn_Combinados = False
+        MiArticulo.Article.AplicarDtosDelArticuloEn_Proporciones = False
+        MiArticulo.Article.AplicarDtosDelArticuloEn_Tyc = False
+        MiArticulo.Article.Por_Comision1 = Origen.CampoDecimal(72)
+        MiArticulo.Article.Por_Comision2 = Origen.CampoDecimal(73)
+        MiArticulo.Article.Por_Comision3 = Origen.CampoDecimal(74)
+        MiArticulo.Article.Por_Comision4 = Origen.CampoDecimal(75)
+        MiArticulo.Article.Por_Comision5 = Origen.CampoDecimal(76)
+        MiArticulo.Article.Descripcion_Proporcion_1 = Origen.CampoString(202)
+        MiArticulo.Article.Es_Activar_Proporcion_2 = Origen.CampoLogico(82)
+        MiArticulo.Article.Es_Activar_Proporcion_3 = Origen.CampoLogico(90)
+        MiArticulo.Article.Es_Activar_Proporcion_4 = Origen.CampoLogico(154)
+        MiArticulo.Article.Es_Activar_Proporcion_5 = Origen.CampoLogico(162)
+        MiArticulo.Article.Es_Activar_Proporcion_6 = Origen.CampoLogico(170)
+        MiArticulo.Article.Es_Activar_Proporcion_7 = Origen.CampoLogico(178)
+        MiArticulo.Article.Es_Activar_Proporcion_8 = Origen.CampoLogico(186)
+        MiArticulo.Article.Es_Activar_Proporcion_9 = Origen.CampoLogico(194)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_2 = Origen.CampoDecimal(89)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_3 = Origen.CampoDecimal(97)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_4 = Origen.CampoDecimal(161)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_5 = Origen.CampoDecimal(169)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_6 = Origen.CampoDecimal(177)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_7 = Origen.CampoDecimal(185)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_8 = Origen.CampoDecimal(193)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_9 = Origen.CampoDecimal(201)
+        MiArticulo.Article.Descripcion_Proporcion_2 = Origen.CampoString(83)
+        MiArticulo.Article.Descripcion_Proporcion_3 = Origen.CampoString(91)
+        MiArticulo.Article.Descripcion_Proporcion_4 = Origen.CampoString(155)
+        MiArticulo.Article.Descripcion_Proporcion_5 = Origen.CampoString(163)
+        MiArticulo.Article.Descripcion_Proporcion_6 = Origen.CampoString(171)
+        MiArticulo.Article.Descripcion_Proporcion_7 = Origen.CampoString(179)
+        MiArticulo.Article.Descripcion_Proporcion_8 = Origen.CampoString(187)
+        MiArticulo.Article.Descripcion_Proporcion_9 = Origen.CampoString(195)
+        MiArticulo.Article.PVP1_Proporcion_2 = Origen.CampoDecimal(84)
+        MiArticulo.Article.PVP1_Proporcion_3 = Origen.CampoDecimal(92)
+        MiArticulo.Article.PVP1_Proporcion_4 = Origen.CampoDecimal(156)
+        MiArticulo.Article.PVP1_Proporcion_5 = Origen.CampoDecimal(164)
+        MiArticulo.Article.PVP1_Proporcion_6 = Origen.CampoDecimal(172)
+        MiArticulo.Article.PVP1_Proporcion_7 = Origen.CampoDecimal(180)
+        MiArticulo.Article.PVP1_Proporcion_8 = Origen.CampoDecimal(188)
+        MiArticulo.Article.PVP1_Proporcion_9 = Origen.CampoDecimal(196)
+        MiArticulo.Article.PVP2_Proporcion_2 = Origen.CampoDecimal(85)
+        MiArticulo.Article.PVP2_Proporcion_3 = Origen.CampoDecimal(93)
+        MiArticulo.Article.PVP2_Proporcion_4 = Origen.CampoDecimal(157)
+        MiArticulo.Article.PVP2_Proporcion_5 = Origen.CampoDecimal(165)
+        MiArticulo.Article.PVP2_Proporcion_6 = Origen.CampoDecimal(173)
+        MiArticulo.Article.PVP2_Proporcion_7 = Origen.CampoDecimal(181)
+        MiArticulo.Article.PVP2_Proporcion_8 = Origen.CampoDecimal(189)
+        MiArticulo.Article.PVP2_Proporcion_9 = Origen.CampoDecimal(197)
+        MiArticulo.Article.PVP3_Proporcion_2 = Origen.CampoDecimal(86)
+        MiArticulo.Article.PVP3_Proporcion_3 = Origen.CampoDecimal(94)
+        MiArticulo.Article.PVP3_Proporcion_4 = Origen.CampoDecimal(158)
+        MiArticulo.Article.PVP3_Proporcion_5 = Origen.CampoDecimal(166)
+        MiArticulo.Article.PVP3_Proporcion_6 = Origen.CampoDecimal(174)
+        MiArticulo.Article.PVP3_Proporcion_7 = Origen.CampoDecimal(182)
+        MiArticulo.Article.PVP3_Proporcion_8 = Origen.CampoDecimal(190)
+        MiArticulo.Article.PVP3_Proporcion_9 = Origen.CampoDecimal(198)
+        MiArticulo.Article.PVP4_Proporcion_2 = Origen.CampoDecimal(87)
+        MiArticulo.Article.PVP4_Proporcion_3 = Origen.CampoDecimal(95)
+        MiArticulo.Article.PVP4_Proporcion_4 = Origen.CampoDecimal(159)
+        MiArticulo.Article.PVP4_Proporcion_5 = Origen.CampoDecimal(167)
+        MiArticulo.Article.PVP4_Proporcion_6 = Origen.CampoDecimal(175)
+        MiArticulo.Article.PVP4_Proporcion_7 = Origen.CampoDecimal(183)
+        MiArticulo.Article.PVP4_Proporcion_8 = Origen.CampoDecimal(191)
+        MiArticulo.Article.PVP4_Proporcion_9 = Origen.CampoDecimal(199)
+        MiArticulo.Article.PVP5_Proporcion_2 = Origen.CampoDecimal(88)
+        MiArticulo.Article.PVP5_Proporcion_3 = Origen.CampoDecimal(96)
+        MiArticulo.Article.PVP5_Proporcion_4 = Origen.CampoDecimal(160)
+        MiArticulo.Article.PVP5_Proporcion_5 = Origen.CampoDecimal(168)
+        MiArticulo.Article.PVP5_Proporcion_6 = Origen.CampoDecimal(176)
+        MiArticulo.Article.PVP5_Proporcion_7 = Origen.CampoDecimal(184)
+        MiArticulo.Article.PVP5_Proporcion_8 = Origen.CampoDecimal(192)
+        MiArticulo.Article.PVP5_Proporcion_9 = Origen.CampoDecimal(200)
+        MiArticulo.Article.Codigo_Perfil_Comentario = 1
+        MiArticulo.Article.PerfilComentarios_Jalsavelnda = 0
+        MiArticulo.Article.Articulo_Con_Alergias = False
+        MiArticulo.Article.Descripcion_Ampliada = ""
+        MiArticulo.Article.Descripcion_Adicional = ""
+        MiArticulo.Article.PerfilComentarios_SyleNex = 0
+        MiArticulo.Article.RutaGrafico_SyleNex = ""
+        MiArticulo.Article.Es_Combinable = Origen.CampoLogico(68)
+        MiArticulo.Article.Precio_Base_Combinado_1 = Origen.CampoDecimal(57)
+        MiArticulo.Article.Precio_Base_Combinado_2 = Origen.CampoDecimal(58)
+        MiArticulo.Article.Precio_Base_Combinado_3 = Origen.CampoDecimal(59)
+        MiArticulo.Article.Precio_Base_Combinado_4 = Origen.CampoDecimal(60)
+        MiArticulo.Article.Precio_Base_Combinado_5 = Origen.CampoDecimal(61)
+        MiArticulo.Article.Precio_Aux_Combinado_1 = Origen.CampoDecimal(62)
+        MiArticulo.Article.Precio_Aux_Combinado_2 = Origen.CampoDecimal(63)
+        MiArticulo.Article.Precio_Aux_Combinado_3 = Origen.CampoDecimal(64)
+        MiArticulo.Article.Precio_Aux_Combinado_4 = Origen.CampoDecimal(65)
+        MiArticulo.Article.Precio_Aux_Combinado_5 = Origen.CampoDecimal(66)
+        MiArticulo.Article.Es_Activar_Siempre_Combinado = Origen.CampoLogico(151)
+        MiArticulo.Article.Obligatoriedad_Combinado = Origen.CampoDecimal(136)
 
         ' Source values 0, 1 and 3 become association type 1, value 2 stays 2, and value 4 becomes
         ' 3. Any other value leaves the field as it was before this Select.
         Select Case Origen.CampoDecimal(121)
           Case 0
-            MiArticulo.Articulo.Tipo_Asociacion_Combinado = 1
+            MiArticulo.Article.Tipo_Asociacion_Combinado = 1
           Case 1
-            MiArticulo.Articulo.Tipo_Asociacion_Combinado = 1
+            MiArticulo.Article.Tipo_Asociacion_Combinado = 1
           Case 2
-            MiArticulo.Articulo.Tipo_Asociacion_Combinado = 2
+            MiArticulo.Article.Tipo_Asociacion_Combinado = 2
           Case 3
-            MiArticulo.Articulo.Tipo_Asociacion_Combinado = 1
+            MiArticulo.Article.Tipo_Asociacion_Combinado = 1
           Case 4
-            MiArticulo.Articulo.Tipo_Asociacion_Combinado = 3
+            MiArticulo.Article.Tipo_Asociacion_Combinado = 3
         End Select
 
-        MiArticulo.Articulo.Codigo_Depto_Asoc_Combinado = Origen.CampoCodigo(120)
-        MiArticulo.Articulo.Es_Articulo_Con_Puntos = Origen.CampoLogico(124)
-        MiArticulo.Articulo.Puntos_Extra = Origen.CampoDecimal(125)
-        MiArticulo.Articulo.Puntos_Por_Cada_X_Importe = Origen.CampoDecimal(218)
-        MiArticulo.Articulo.Puntos_Regalar_Y_Puntos = Origen.CampoDecimal(219)
-        MiArticulo.Articulo.Es_Articulo_Regalo = Origen.CampoLogico(126)
-        MiArticulo.Articulo.Puntos_Necesarios_Articulo_Regalo = Origen.CampoDecimal(127)
-        MiArticulo.Articulo.Es_Modificado_Etiquetas = Origen.CampoLogico(81)
+        MiArticulo.Article.Codigo_Depto_Asoc_Combinado = Origen.CampoCodigo(120)
+        MiArticulo.Article.Es_Articulo_Con_Puntos = Origen.CampoLogico(124)
+        MiArticulo.Article.Puntos_Extra = Origen.CampoDecimal(125)
+        MiArticulo.Article.Puntos_Por_Cada_X_Importe = Origen.CampoDecimal(218)
+        MiArticulo.Article.Puntos_Regalar_Y_Puntos = Origen.CampoDecimal(219)
+        MiArticulo.Article.Es_Articulo_Regalo = Origen.CampoLogico(126)
+        MiArticulo.Article.Puntos_Necesarios_Articulo_Regalo = Origen.CampoDecimal(127)
+        MiArticulo.Article.Es_Modificado_Etiquetas = Origen.CampoLogico(81)
 
 
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_1 = False
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_2 = False
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_3 = False
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_4 = False
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_5 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_1 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_2 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_3 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_4 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_5 = False
 
-        MiArticulo.Articulo.ActivarComentAuto = Origen.CampoLogico(223)
-        MiArticulo.Articulo.Precio_Modificable = Origen.CampoLogico(134)
+        MiArticulo.Article.ActivarComentAuto = Origen.CampoLogico(223)
+        MiArticulo.Article.Precio_Modificable = Origen.CampoLogico(134)
 
-        MiArticulo.Articulo.Articulo_Inactivo = False
-        MiArticulo.Articulo.Cuenta_PGC_Compras = ""
-        MiArticulo.Articulo.Cuenta_PGC_Ventas = ""
-        MiArticulo.Articulo.NO_VenderComoInvitacion = False
+        MiArticulo.Article.Articulo_Inactivo = False
+        MiArticulo.Article.Cuenta_PGC_Compras = ""
+        MiArticulo.Article.Cuenta_PGC_Ventas = ""
+        MiArticulo.Article.NO_VenderComoInvitacion = False
 
         ' FechaUltimaModificacion gets the minimum date from zSQL, not the time of the
         ' import.
-        MiArticulo.Articulo.FechaUltimaModificacion = zSQL.FechaMinima()
+        MiArticulo.Article.FechaUltimaModificacion = zSQL.FechaMinima()
 
 
         'Precios pactados
@@ -468,18 +468,18 @@ Partial Public Class ArticleImporter3
           If GeneraTarifaInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 1
             drTarifas.Linea = Contador
 
             ' One of the two price columns carries the PVP and the other is 0. Example: PVP1 12.10
             ' with PreciosConIVA_1 on gives Precio_Con_IVA 12.10 and Precio_Sin_IVA 0.
             If PreciosConIVA_1 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP1
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP1
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP1
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP1
             End If
 
             ' The list discount is read again from source column 52, the same value given to Dto1
@@ -487,11 +487,11 @@ Partial Public Class ArticleImporter3
             ' commissions are copied to every list.
             drTarifas.Dto1 = Origen.CampoDecimal(52)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 1 del artículo " & Origen.CampoCodigo(1), 1)
@@ -503,25 +503,25 @@ Partial Public Class ArticleImporter3
           If Pvp2ComoInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 2
             drTarifas.Linea = Contador
 
             If PreciosConIVA_2 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP2
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP2
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP2
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP2
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(53)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 2 del artículo " & Origen.CampoCodigo(1), 1)
@@ -534,25 +534,25 @@ Partial Public Class ArticleImporter3
           If Pvp3ComoInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 3
             drTarifas.Linea = Contador
 
             If PreciosConIVA_3 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP3
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP3
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP3
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP3
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(54)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 3 del artículo " & Origen.CampoCodigo(1), 1)
@@ -564,25 +564,25 @@ Partial Public Class ArticleImporter3
           If Pvp4ComoInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 4
             drTarifas.Linea = Contador
 
             If PreciosConIVA_4 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP4
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP4
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP4
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP4
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(55)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 4 del artículo " & Origen.CampoCodigo(1), 1)
@@ -594,25 +594,25 @@ Partial Public Class ArticleImporter3
           If Pvp5ComoInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 5
             drTarifas.Linea = Contador
 
             If PreciosConIVA_5 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP5
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP5
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP5
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP5
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(56)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 5 del artículo " & Origen.CampoCodigo(1), 1)
@@ -622,154 +622,154 @@ Partial Public Class ArticleImporter3
           End If
         End If
 
-        MiArticulo.Articulo.Descrip_Etiqueta_2 = ""
-        MiArticulo.Articulo.Descrip_Etiqueta_3 = ""
-        MiArticulo.Articulo.Es_Autoescandallado = False
+        MiArticulo.Article.Descrip_Etiqueta_2 = ""
+        MiArticulo.Article.Descrip_Etiqueta_3 = ""
+        MiArticulo.Article.Es_Autoescandallado = False
         ' The kitchen description takes source column 2 directly, so it stays empty when the
         ' source description is empty, even though Descripcion got the generic text.
-        MiArticulo.Articulo.Descripcion_Cocina = Origen.CampoString(2)
-        MiArticulo.Articulo.Descripcion_Graf_Lin_3 = ""
-        MiArticulo.Articulo.Libre1 = False
-        MiArticulo.Articulo.Libre2 = False
-        MiArticulo.Articulo.Libre3 = False
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_2 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_3 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_4 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_5 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_6 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_7 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_8 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_9 = 0
-        MiArticulo.Articulo.Activar_Coste_Manual_En_Ventas = False
-        MiArticulo.Articulo.Coste_Manual = 0
-        MiArticulo.Articulo.Fecha_Inicial_Oferta = zSQL.FechaMinima()
-        MiArticulo.Articulo.Fecha_Final_Oferta = zSQL.FechaMinima()
-        MiArticulo.Articulo.Tipo_Oferta_Activa = 0
-        MiArticulo.Articulo.Oferta1_Precio = 0
-        MiArticulo.Articulo.Oferta1_Dto = 0
-        MiArticulo.Articulo.Oferta2_Cada_x_Uds = 0
-        MiArticulo.Articulo.Oferta2_TipoPrecio_Primeras = 0
-        MiArticulo.Articulo.Oferta2_x_Uds_Regalo = 0
-        MiArticulo.Articulo.Oferta2_Plu_Regalo = 0
-        MiArticulo.Articulo.Oferta2_Dep_Regalo = 0
-        MiArticulo.Articulo.Oferta2_Descrip_Regalo = ""
-        MiArticulo.Articulo.Oferta3_Primeras_x_Uds = 0
-        MiArticulo.Articulo.Oferta3_TipoPrecio_Primeras = 0
-        MiArticulo.Articulo.Oferta3_Precio_Primeras = 0
-        MiArticulo.Articulo.Oferta3_Siguientes_x_Uds = 0
-        MiArticulo.Articulo.Oferta3_Precio_Siguientes = 0
-        MiArticulo.Articulo.Oferta4_Cada_x_Uds = 0
-        MiArticulo.Articulo.Oferta4_Precio = 0
-        MiArticulo.Articulo.Oferta5_Desde_x_Uds_1 = 0
-        MiArticulo.Articulo.Oferta5_Hasta_x_Uds_1 = 0
-        MiArticulo.Articulo.Oferta5_Precio_1 = 0
-        MiArticulo.Articulo.Oferta5_Descuento_1 = 0
-        MiArticulo.Articulo.Oferta5_Desde_x_Uds_2 = 0
-        MiArticulo.Articulo.Oferta5_Hasta_x_Uds_2 = 0
-        MiArticulo.Articulo.Oferta5_Precio_2 = 0
-        MiArticulo.Articulo.Oferta5_Descuento_2 = 0
-        MiArticulo.Articulo.Oferta5_Desde_x_Uds_3 = 0
-        MiArticulo.Articulo.Oferta5_Hasta_x_Uds_3 = 0
-        MiArticulo.Articulo.Oferta5_Precio_3 = 0
-        MiArticulo.Articulo.Oferta5_Descuento_3 = 0
-        MiArticulo.Articulo.Oferta5_Desde_x_Uds_4 = 0
-        MiArticulo.Articulo.Oferta5_Hasta_x_Uds_4 = 0
-        MiArticulo.Articulo.Oferta5_Precio_4 = 0
-        MiArticulo.Articulo.Oferta5_Descuento_4 = 0
-        MiArticulo.Articulo.Prefijo_Texto_Oferta = ""
-        MiArticulo.Articulo.Descripcion_Combinado = Origen.CampoString(42)
-        MiArticulo.Articulo.Es_PlatoDeMenu = False
-        MiArticulo.Articulo.CodigoAsocMenu = 0
-        MiArticulo.Articulo.CodigoAsocPack = 0
-        MiArticulo.Articulo.CodigoAsocFastFood = 0
-        MiArticulo.Articulo.CodigoAsocSugerencias = 0
-        MiArticulo.Articulo.Descripcion_Combinado = Origen.CampoString(42)
-        MiArticulo.Articulo.UltimaFechaUPC = zSQL.FechaMinima()
-        MiArticulo.Articulo.Codigo_Maxipantalla_Asoc_Combinado = Origen.CampoCodigo(132)
-        MiArticulo.Articulo.SDO_Por_Cada_Unidad = 0
-        MiArticulo.Articulo.SDO_Aplicar_x_Unidades = 0
-        MiArticulo.Articulo.SDO_Tipo_Aplicar = 0
-        MiArticulo.Articulo.SDO_Plu_Aplicar = 0
-        MiArticulo.Articulo.SDO_Depar_Aplicar = 0
-        MiArticulo.Articulo.SDO_Tipo_Precio_Aplicar = 0
-        MiArticulo.Articulo.SDO_Desc_Texto_Oferta = ""
-        MiArticulo.Articulo.CodigoAsocPerfilSuplementos = 0
-        MiArticulo.Articulo.PerfilSuplementos_Jalsavelnda = 0
-        MiArticulo.Articulo.Articulo_Entrada = False
-        MiArticulo.Articulo.Comentario_TipoEntrada1 = ""
-        MiArticulo.Articulo.Comentario_TipoEntrada2 = ""
-        MiArticulo.Articulo.Comentario_TipoEntrada3 = ""
-        MiArticulo.Articulo.Adulto_Menos = 0
-        MiArticulo.Articulo.Tipo_Precio_Consumicion = 0
-        MiArticulo.Articulo.Numero_Consumiciones_Entrada = 0
-        MiArticulo.Articulo.Articulo_Apto_Menores = False
-        MiArticulo.Articulo.Articulo_Con_Num_Serie = False
-        MiArticulo.Articulo.Pedir_Relaciones_Publicas = False
-        MiArticulo.Articulo.Opcion_Impresion_Entradas = 1
-        MiArticulo.Articulo.Opcion_Impresion_Consumiciones = 1
-        MiArticulo.Articulo.Disenyo_Entradas = ""
-        MiArticulo.Articulo.Disenyo_Consumiciones = ""
-        MiArticulo.Articulo.Es_Guardarropa = False
-        MiArticulo.Articulo.Numero_Prendas = 0
-        MiArticulo.Articulo.Num_Impresiones_Guardarropa = 0
-        MiArticulo.Articulo.Codigo_ConfigGuardarropa = 0
-        MiArticulo.Articulo.Articulo_Trazabilidad = False
-        MiArticulo.Articulo.Perfil_Trazabilidad = 0
-        MiArticulo.Articulo.Codigo_Marca = Marca
-        MiArticulo.Articulo.Codigo_TipoArticulo = TipoArticulo
-        MiArticulo.Articulo.Bloqueo_Compras = False
-        MiArticulo.Articulo.Motivo_Bloqueo_Compras = ""
-        MiArticulo.Articulo.Bloqueo_Ventas = False
-        MiArticulo.Articulo.Motivo_Bloqueo_Ventas = ""
-        MiArticulo.Articulo.Observaciones_Factur = ""
+        MiArticulo.Article.Descripcion_Cocina = Origen.CampoString(2)
+        MiArticulo.Article.Descripcion_Graf_Lin_3 = ""
+        MiArticulo.Article.Libre1 = False
+        MiArticulo.Article.Libre2 = False
+        MiArticulo.Article.Libre3 = False
+        MiArticulo.Article.PLU_Descontar_Proporcion_2 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_3 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_4 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_5 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_6 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_7 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_8 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_9 = 0
+        MiArticulo.Article.Activar_Coste_Manual_En_Ventas = False
+        MiArticulo.Article.Coste_Manual = 0
+        MiArticulo.Article.Fecha_Inicial_Oferta = zSQL.FechaMinima()
+        MiArticulo.Article.Fecha_Final_Oferta = zSQL.FechaMinima()
+        MiArticulo.Article.Tipo_Oferta_Activa = 0
+        MiArticulo.Article.Oferta1_Precio = 0
+        MiArticulo.Article.Oferta1_Dto = 0
+        MiArticulo.Article.Oferta2_Cada_x_Uds = 0
+        MiArticulo.Article.Oferta2_TipoPrecio_Primeras = 0
+        MiArticulo.Article.Oferta2_x_Uds_Regalo = 0
+        MiArticulo.Article.Oferta2_Plu_Regalo = 0
+        MiArticulo.Article.Oferta2_Dep_Regalo = 0
+        MiArticulo.Article.Oferta2_Descrip_Regalo = ""
+        MiArticulo.Article.Oferta3_Primeras_x_Uds = 0
+        MiArticulo.Article.Oferta3_TipoPrecio_Primeras = 0
+        MiArticulo.Article.Oferta3_Precio_Primeras = 0
+        MiArticulo.Article.Oferta3_Siguientes_x_Uds = 0
+        MiArticulo.Article.Oferta3_Precio_Siguientes = 0
+        MiArticulo.Article.Oferta4_Cada_x_Uds = 0
+        MiArticulo.Article.Oferta4_Precio = 0
+        MiArticulo.Article.Oferta5_Desde_x_Uds_1 = 0
+        MiArticulo.Article.Oferta5_Hasta_x_Uds_1 = 0
+        MiArticulo.Article.Oferta5_Precio_1 = 0
+        MiArticulo.Article.Oferta5_Descuento_1 = 0
+        MiArticulo.Article.Oferta5_Desde_x_Uds_2 = 0
+        MiArticulo.Article.Oferta5_Hasta_x_Uds_2 = 0
+        MiArticulo.Article.Oferta5_Precio_2 = 0
+        MiArticulo.Article.Oferta5_Descuento_2 = 0
+        MiArticulo.Article.Oferta5_Desde_x_Uds_3 = 0
+        MiArticulo.Article.Oferta5_Hasta_x_Uds_3 = 0
+        MiArticulo.Article.Oferta5_Precio_3 = 0
+        MiArticulo.Article.Oferta5_Descuento_3 = 0
+        MiArticulo.Article.Oferta5_Desde_x_Uds_4 = 0
+        MiArticulo.Article.Oferta5_Hasta_x_Uds_4 = 0
+        MiArticulo.Article.Oferta5_Precio_4 = 0
+        MiArticulo.Article.Oferta5_Descuento_4 = 0
+        MiArticulo.Article.Prefijo_Texto_Oferta = ""
+        MiArticulo.Article.Descripcion_Combinado = Origen.CampoString(42)
+        MiArticulo.Article.Es_PlatoDeMenu = False
+        MiArticulo.Article.CodigoAsocMenu = 0
+        MiArticulo.Article.CodigoAsocPack = 0
+        MiArticulo.Article.CodigoAsocFastFood = 0
+        MiArticulo.Article.CodigoAsocSugerencias = 0
+        MiArticulo.Article.Descripcion_Combinado = Origen.CampoString(42)
+        MiArticulo.Article.UltimaFechaUPC = zSQL.FechaMinima()
+        MiArticulo.Article.Codigo_Maxipantalla_Asoc_Combinado = Origen.CampoCodigo(132)
+        MiArticulo.Article.SDO_Por_Cada_Unidad = 0
+        MiArticulo.Article.SDO_Aplicar_x_Unidades = 0
+        MiArticulo.Article.SDO_Tipo_Aplicar = 0
+        MiArticulo.Article.SDO_Plu_Aplicar = 0
+        MiArticulo.Article.SDO_Depar_Aplicar = 0
+        MiArticulo.Article.SDO_Tipo_Precio_Aplicar = 0
+        MiArticulo.Article.SDO_Desc_Texto_Oferta = ""
+        MiArticulo.Article.CodigoAsocPerfilSuplementos = 0
+        MiArticulo.Article.PerfilSuplementos_Jalsavelnda = 0
+        MiArticulo.Article.Articulo_Entrada = False
+        MiArticulo.Article.Comentario_TipoEntrada1 = ""
+        MiArticulo.Article.Comentario_TipoEntrada2 = ""
+        MiArticulo.Article.Comentario_TipoEntrada3 = ""
+        MiArticulo.Article.Adulto_Menos = 0
+        MiArticulo.Article.Tipo_Precio_Consumicion = 0
+        MiArticulo.Article.Numero_Consumiciones_Entrada = 0
+        MiArticulo.Article.Articulo_Apto_Menores = False
+        MiArticulo.Article.Articulo_Con_Num_Serie = False
+        MiArticulo.Article.Pedir_Relaciones_Publicas = False
+        MiArticulo.Article.Opcion_Impresion_Entradas = 1
+        MiArticulo.Article.Opcion_Impresion_Consumiciones = 1
+        MiArticulo.Article.Disenyo_Entradas = ""
+        MiArticulo.Article.Disenyo_Consumiciones = ""
+        MiArticulo.Article.Es_Guardarropa = False
+        MiArticulo.Article.Numero_Prendas = 0
+        MiArticulo.Article.Num_Impresiones_Guardarropa = 0
+        MiArticulo.Article.Codigo_ConfigGuardarropa = 0
+        MiArticulo.Article.Articulo_Trazabilidad = False
+        MiArticulo.Article.Perfil_Trazabilidad = 0
+        MiArticulo.Article.Codigo_Marca = Marca
+        MiArticulo.Article.Codigo_TipoArticulo = TipoArticulo
+        MiArticulo.Article.Bloqueo_Compras = False
+        MiArticulo.Article.Motivo_Bloqueo_Compras = ""
+        MiArticulo.Article.Bloqueo_Ventas = False
+        MiArticulo.Article.Motivo_Bloqueo_Ventas = ""
+        MiArticulo.Article.Observaciones_Factur = ""
 
         ' Only the values 2 and 3 in source column 27 make the article sellable at the point of
         ' sale.
         If Origen.CampoDecimal(27) = 2 OrElse Origen.CampoDecimal(27) = 3 Then
-          MiArticulo.Articulo.Es_Articulo_Vendible_TPV = True
+          MiArticulo.Article.Es_Articulo_Vendible_TPV = True
         Else
-          MiArticulo.Articulo.Es_Articulo_Vendible_TPV = False
+          MiArticulo.Article.Es_Articulo_Vendible_TPV = False
         End If
 
         ' Whether the article is sellable in management follows the edition, not the source data.
-        MiArticulo.Articulo.Es_Articulo_Vendible_Gestion = AppConfiguration.IsManagementEdition()
+        MiArticulo.Article.Es_Articulo_Vendible_Gestion = AppConfiguration.IsManagementEdition()
 
-        MiArticulo.Articulo.PuntoVerde_Por_Importe_Porcentaje = 0
-        MiArticulo.Articulo.PuntoVerde_Importe = 0
-        MiArticulo.Articulo.PuntoVerde_Porcentaje = 0
-        MiArticulo.Articulo.PuntoVerde_IncluirEnElPrecio = False
-        MiArticulo.Articulo.CodigoAsocTratamiento = 0
-        MiArticulo.Articulo.CodigoAsocBono = 0
+        MiArticulo.Article.PuntoVerde_Por_Importe_Porcentaje = 0
+        MiArticulo.Article.PuntoVerde_Importe = 0
+        MiArticulo.Article.PuntoVerde_Porcentaje = 0
+        MiArticulo.Article.PuntoVerde_IncluirEnElPrecio = False
+        MiArticulo.Article.CodigoAsocTratamiento = 0
+        MiArticulo.Article.CodigoAsocBono = 0
 
         If AppConfiguration.IsOneEdition() Then
           ' In the One edition, an article whose sales department is in ServiceDepartments gets 1
           ' and any other gets 2. The check uses the department as read from the source, before
           ' the save loop may replace it with 99.
-          If ServiceDepartments.Contains(MiArticulo.Articulo.Cod_Depto_Venta) Then
-            MiArticulo.Articulo.Producto_Servicio = 1
+          If ServiceDepartments.Contains(MiArticulo.Article.Cod_Depto_Venta) Then
+            MiArticulo.Article.Producto_Servicio = 1
           Else
-            MiArticulo.Articulo.Producto_Servicio = 2
+            MiArticulo.Article.Producto_Servicio = 2
           End If
         Else
           'Booking
-          MiArticulo.Articulo.Producto_Servicio = 1
+          MiArticulo.Article.Producto_Servicio = 1
         End If
 
-        MiArticulo.Articulo.Articulo_Web = False
-        MiArticulo.Articulo.ArticuloDestacable_Web = False
-        MiArticulo.Articulo.Producto_Outlet = False
-        MiArticulo.Articulo.KeyWords = ""
+        MiArticulo.Article.Articulo_Web = False
+        MiArticulo.Article.ArticuloDestacable_Web = False
+        MiArticulo.Article.Producto_Outlet = False
+        MiArticulo.Article.KeyWords = ""
 
         Dim Escandallado As Decimal
 
         Escandallado = Origen.CampoDecimal(35)
         If Escandallado > 1 Then
           'Esto se hace para que active tambien el check de 'es_escandallado'
-          MiArticulo.Articulo.Es_Coeficientes = True
+          MiArticulo.Article.Es_Coeficientes = True
           MiArticulo.Establecer_UdsEscandalladas_UdsEtiquetas(Escandallado)
         End If
         'Tambien establecemos que el regimen de iva es el de por defecto
-        MiArticulo.Articulo.RegimenIvaForzado = -1
+        MiArticulo.Article.RegimenIvaForzado = -1
 
         ' Each failed save is retried after the rejected references are replaced with fallback
         ' codes and the source value is logged. A column not listed below writes its message to
@@ -778,7 +778,7 @@ Partial Public Class ArticleImporter3
         ' returns the exception text and no later article is imported.
         While Not MiArticulo.Grabar(False, True, True, True)
 
-          Dim ListaColumnas() As DataColumn = MiArticulo.Articulo.GetColumnsInError()
+          Dim ListaColumnas() As DataColumn = MiArticulo.Article.GetColumnsInError()
           Dim ColumnaError As DataColumn
 
           If ListaColumnas.Length > 0 Then
@@ -788,25 +788,25 @@ Partial Public Class ArticleImporter3
               Select Case ColumnaError.ColumnName
                 Case "Cod_IVA_Compra"
                   WriteLog("Código de Iva Compra " & Origen.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.Cod_IVA_Compra = 99
+                  MiArticulo.Article.Cod_IVA_Compra = 99
                 Case "Codigo_IVA_Venta"
                   WriteLog("Código de Iva Venta  " & Origen.CampoCodigo(67) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.Codigo_IVA_Venta = 99
+                  MiArticulo.Article.Codigo_IVA_Venta = 99
                 Case "Codigo_Maxipantalla_Asoc_Combinado"
                   WriteLog("Código de Maxipantalla  " & Origen.CampoCodigo(132) & " inexistente, se configurará codigo 0", 1)
-                  MiArticulo.Articulo.Codigo_Maxipantalla_Asoc_Combinado = 0
+                  MiArticulo.Article.Codigo_Maxipantalla_Asoc_Combinado = 0
                 Case "CodFamilia"
                   WriteLog("Código de Familia  " & Origen.CampoCodigo(3) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.CodFamilia = 99
+                  MiArticulo.Article.CodFamilia = 99
                 Case "CodSubfamilia"
                   WriteLog("Código de SubFamilia  " & Origen.CampoCodigo(4) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.CodSubfamilia = 99
+                  MiArticulo.Article.CodSubfamilia = 99
                 Case "Proveedor_Por_Defecto"
                   WriteLog("Código de Proveedor  " & Origen.CampoCodigo(135) & " inexistente. No se configurará", 1)
-                  MiArticulo.Articulo.Proveedor_Por_Defecto = 0
+                  MiArticulo.Article.Proveedor_Por_Defecto = 0
                 Case "Cod_Depto_Venta"
                   WriteLog("Código de Departamento  " & Origen.CampoCodigo(40) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.Cod_Depto_Venta = 99
+                  MiArticulo.Article.Cod_Depto_Venta = 99
                 Case Else
                   Dim Mensaje As String = String.Format("Tabla {0} código {1} no generado. Error en columna {2}: {3}", ColumnaError.Table.TableName, Origen.CampoCodigo(1), ColumnaError.ColumnName, MiArticulo.CadenaExcepcion)
                   WriteLog(Mensaje, 2)
@@ -851,30 +851,30 @@ Partial Public Class ArticleImporter3
         ' Dt_Esca.
         MiArticulo.Nuevo(Origen.CampoCodigo(1))
 
-        MiArticulo.Articulo.Descripcion = Origen.CampoString(2)
-        If MiArticulo.Articulo.Descripcion = "" Then MiArticulo.Articulo.Descripcion = "Descripción Genérica"
-        MiArticulo.Articulo.CodFamilia = Origen.CampoCodigo(3)
-        MiArticulo.Articulo.CodSubfamilia = Origen.CampoCodigo(4)
-        MiArticulo.Articulo.Es_Inventariable = Origen.CampoLogico(24)
-        MiArticulo.Articulo.Cod_IVA_Compra = Origen.CampoCodigo(19)
-        MiArticulo.Articulo.Uds_Iniciales = 0
-        MiArticulo.Articulo.Importe_Inicial = 0
-        MiArticulo.Articulo.Uds_Compra = 0
-        MiArticulo.Articulo.Importe_Compra = 0
-        MiArticulo.Articulo.PMC = 0
-        MiArticulo.Articulo.UPC = 0
-        MiArticulo.Articulo.Proveedor_Por_Defecto = Origen.CampoCodigo(135)
-        MiArticulo.Articulo.Tipo_Envase_Unidad = Origen.CampoString(139)
-        MiArticulo.Articulo.Uds_Por_Caja = Origen.CampoDecimal(35)
-        MiArticulo.Articulo.Precio_Por_Caja = 0
-        MiArticulo.Articulo.Emitir_Etiqueta = Origen.CampoLogico(37)
-        MiArticulo.Articulo.Descrip_Etiqueta_1 = Origen.CampoString(123)
-        MiArticulo.Articulo.Proporcion_Ud_Superior = Origen.CampoDecimal(140)
-        MiArticulo.Articulo.Precio_Venta_Ud_Superior = Origen.CampoDecimal(141)
-        MiArticulo.Articulo.Es_Escandallado = Origen.CampoLogico(8)
+        MiArticulo.Article.Descripcion = Origen.CampoString(2)
+        If MiArticulo.Article.Descripcion = "" Then MiArticulo.Article.Descripcion = "Descripción Genérica"
+        MiArticulo.Article.CodFamilia = Origen.CampoCodigo(3)
+        MiArticulo.Article.CodSubfamilia = Origen.CampoCodigo(4)
+        MiArticulo.Article.Es_Inventariable = Origen.CampoLogico(24)
+        MiArticulo.Article.Cod_IVA_Compra = Origen.CampoCodigo(19)
+        MiArticulo.Article.Uds_Iniciales = 0
+        MiArticulo.Article.Importe_Inicial = 0
+        MiArticulo.Article.Uds_Compra = 0
+        MiArticulo.Article.Importe_Compra = 0
+        MiArticulo.Article.PMC = 0
+        MiArticulo.Article.UPC = 0
+        MiArticulo.Article.Proveedor_Por_Defecto = Origen.CampoCodigo(135)
+        MiArticulo.Article.Tipo_Envase_Unidad = Origen.CampoString(139)
+        MiArticulo.Article.Uds_Por_Caja = Origen.CampoDecimal(35)
+        MiArticulo.Article.Precio_Por_Caja = 0
+        MiArticulo.Article.Emitir_Etiqueta = Origen.CampoLogico(37)
+        MiArticulo.Article.Descrip_Etiqueta_1 = Origen.CampoString(123)
+        MiArticulo.Article.Proporcion_Ud_Superior = Origen.CampoDecimal(140)
+        MiArticulo.Article.Precio_Venta_Ud_Superior = Origen.CampoDecimal(141)
+        MiArticulo.Article.Es_Escandallado = Origen.CampoLogico(8)
 
         'Miramos que la primera línea de escandallos sea igual
-        If MiArticulo.Articulo.Es_Escandallado Then
+        If MiArticulo.Article.Es_Escandallado Then
           ' This list holds the component codes already turned into lines for this article. When a
           ' component repeats in the source, only its first row is kept. A code is recorded even
           ' when its line was rejected, so later rows for that component are skipped as well.
@@ -884,11 +884,11 @@ Partial Public Class ArticleImporter3
           ' the code, Tipo_Escandallo and Es_Autoescandallado are not set here.
           If EscandalloDeEsteArticulo.Length > 0 Then
             If Origen.CampoCodigo(1) = CLng(EscandalloDeEsteArticulo(0)(1)) Then
-              MiArticulo.Articulo.Tipo_Escandallo = 2
-              MiArticulo.Articulo.Es_Autoescandallado = True
+              MiArticulo.Article.Tipo_Escandallo = 2
+              MiArticulo.Article.Es_Autoescandallado = True
             Else
-              MiArticulo.Articulo.Tipo_Escandallo = 3
-              MiArticulo.Articulo.Es_Autoescandallado = False
+              MiArticulo.Article.Tipo_Escandallo = 3
+              MiArticulo.Article.Es_Autoescandallado = False
             End If
           End If
 
@@ -927,22 +927,22 @@ Partial Public Class ArticleImporter3
         End If
         ' The recipe totals are copied from the source after the lines are built. They are not
         ' recomputed from the lines.
-        MiArticulo.Articulo.Uds_Escandalladas = Origen.CampoDecimal(9)
-        MiArticulo.Articulo.Total_Escandallo_A_PMC = Origen.CampoDecimal(10)
-        MiArticulo.Articulo.Total_Escandallo_A_UPC = Origen.CampoDecimal(11)
+        MiArticulo.Article.Uds_Escandalladas = Origen.CampoDecimal(9)
+        MiArticulo.Article.Total_Escandallo_A_PMC = Origen.CampoDecimal(10)
+        MiArticulo.Article.Total_Escandallo_A_UPC = Origen.CampoDecimal(11)
 
-        MiArticulo.Articulo.Cambiar_PVP_Entrar_AlbaC = Origen.CampoLogico(142)
-        MiArticulo.Articulo.Por_Increm_Precio_1 = Origen.CampoDecimal(143)
-        MiArticulo.Articulo.Por_Increm_Precio_2 = Origen.CampoDecimal(144)
-        MiArticulo.Articulo.Por_Increm_Precio_3 = Origen.CampoDecimal(145)
-        MiArticulo.Articulo.Por_Increm_Precio_4 = Origen.CampoDecimal(146)
-        MiArticulo.Articulo.Por_Increm_Precio_5 = Origen.CampoDecimal(147)
-        MiArticulo.Articulo.Tipo_Redondeo = Origen.CampoDecimal(148)
-        MiArticulo.Articulo.Multiplo_Redondeo = Origen.CampoDecimal(149)
-        MiArticulo.Articulo.No_Dto_Compra_Calculo_Coste = Origen.CampoLogico(152)
-        MiArticulo.Articulo.Cambiar_Precio_Si_Result_Mayor_Actual = Origen.CampoLogico(153)
-        MiArticulo.Articulo.Es_Coeficientes = False
-        MiArticulo.Articulo.Cod_Depto_Venta = Origen.CampoCodigo(40)
+        MiArticulo.Article.Cambiar_PVP_Entrar_AlbaC = Origen.CampoLogico(142)
+        MiArticulo.Article.Por_Increm_Precio_1 = Origen.CampoDecimal(143)
+        MiArticulo.Article.Por_Increm_Precio_2 = Origen.CampoDecimal(144)
+        MiArticulo.Article.Por_Increm_Precio_3 = Origen.CampoDecimal(145)
+        MiArticulo.Article.Por_Increm_Precio_4 = Origen.CampoDecimal(146)
+        MiArticulo.Article.Por_Increm_Precio_5 = Origen.CampoDecimal(147)
+        MiArticulo.Article.Tipo_Redondeo = Origen.CampoDecimal(148)
+        MiArticulo.Article.Multiplo_Redondeo = Origen.CampoDecimal(149)
+        MiArticulo.Article.No_Dto_Compra_Calculo_Coste = Origen.CampoLogico(152)
+        MiArticulo.Article.Cambiar_Precio_Si_Result_Mayor_Actual = Origen.CampoLogico(153)
+        MiArticulo.Article.Es_Coeficientes = False
+        MiArticulo.Article.Cod_Depto_Venta = Origen.CampoCodigo(40)
 
         Try
           'Controlamos que el nombre tenga extensión para que no de excepción si se está insertando un artículo sin fichero de imagen
@@ -953,153 +953,153 @@ Partial Public Class ArticleImporter3
         Catch ex As Exception
           NombreImagen = ""
         End Try
-        MiArticulo.Articulo.Ruta_Grafico = NombreImagen
+        MiArticulo.Article.Ruta_Grafico = NombreImagen
 
-        MiArticulo.Articulo.Descripcion_Abreviada = Origen.CampoString(42)
-        MiArticulo.Articulo.Descripcion_Ticket = Origen.CampoString(43)
-        MiArticulo.Articulo.Descripcion_Display = Origen.CampoString(44)
-        MiArticulo.Articulo.Descripcion_Graf_Lin_1 = Origen.CampoString(45)
-        MiArticulo.Articulo.Descripcion_Graf_Lin_2 = Origen.CampoString(46)
-        MiArticulo.Articulo.Color_Fondo = CInt(Origen.CampoString(137))
-        MiArticulo.Articulo.Color_Letra = CInt(Origen.CampoString(138))
-        MiArticulo.Articulo.Codigo_IVA_Venta = Origen.CampoCodigo(67)
-        MiArticulo.Articulo.Impresora_Aux = Origen.CampoDecimal(130).ToString.Replace("0", "")
-        MiArticulo.Articulo.Es_Vendible = Origen.CampoLogico(70)
-        MiArticulo.Articulo.Es_Descripcion_Libre = Origen.CampoLogico(131)
-        MiArticulo.Articulo.Es_Confirmacion_Precio = False
-        MiArticulo.Articulo.Es_Peso = Origen.CampoLogico(69)
-        MiArticulo.Articulo.Es_Comisionable = Origen.CampoLogico(71)
-        MiArticulo.Articulo.Es_Articulo_Dos_Por_Uno = Origen.CampoLogico(80)
-        MiArticulo.Articulo.Es_No_Imprimir_Ticket_Si_Cero = Origen.CampoLogico(150)
-        MiArticulo.Articulo.Es_No_Avisar_Si_Precio_O_Uds_Cero = Origen.CampoLogico(38)
-        MiArticulo.Articulo.Es_Avisar_Modific_Precio_Peso = Origen.CampoLogico(220)
-        MiArticulo.Articulo.PVP1 = Origen.CampoDecimal(47)
-        MiArticulo.Articulo.PVP2 = Origen.CampoDecimal(48)
-        MiArticulo.Articulo.PVP3 = Origen.CampoDecimal(49)
-        MiArticulo.Articulo.PVP4 = Origen.CampoDecimal(50)
-        MiArticulo.Articulo.PVP5 = Origen.CampoDecimal(51)
-        MiArticulo.Articulo.Dto1 = Origen.CampoDecimal(52)
-        MiArticulo.Articulo.Dto2 = Origen.CampoDecimal(53)
-        MiArticulo.Articulo.Dto3 = Origen.CampoDecimal(54)
-        MiArticulo.Articulo.Dto4 = Origen.CampoDecimal(55)
-        MiArticulo.Articulo.Dto5 = Origen.CampoDecimal(56)
-        MiArticulo.Articulo.AplicarDtosDelArticuloEn_Combinados = False
-        MiArticulo.Articulo.AplicarDtosDelArticuloEn_Proporciones = False
-        MiArticulo.Articulo.AplicarDtosDelArticuloEn_Tyc = False
+        MiArticulo.Article.Descripcion_Abreviada = Origen.CampoString(42)
+        MiArticulo.Article.Descripcion_Ticket = Origen.CampoString(43)
+        MiArticulo.Article.Descripcion_Display = Origen.CampoString(44)
+        MiArticulo.Article.Descripcion_Graf_Lin_1 = Origen.CampoString(45)
+        MiArticulo.Article.Descripcion_Graf_Lin_2 = Origen.CampoString(46)
+        MiArticulo.Article.Color_Fondo = CInt(Origen.CampoString(137))
+        MiArticulo.Article.Color_Letra = CInt(Origen.CampoString(138))
+        MiArticulo.Article.Codigo_IVA_Venta = Origen.CampoCodigo(67)
+        MiArticulo.Article.Impresora_Aux = Origen.CampoDecimal(130).ToString.Replace("0", "")
+        MiArticulo.Article.Es_Vendible = Origen.CampoLogico(70)
+        MiArticulo.Article.Es_Descripcion_Libre = Origen.CampoLogico(131)
+        MiArticulo.Article.Es_Confirmacion_Precio = False
+        MiArticulo.Article.Es_Peso = Origen.CampoLogico(69)
+        MiArticulo.Article.Es_Comisionable = Origen.CampoLogico(71)
+        MiArticulo.Article.Es_Articulo_Dos_Por_Uno = Origen.CampoLogico(80)
+        MiArticulo.Article.Es_No_Imprimir_Ticket_Si_Cero = Origen.CampoLogico(150)
+        MiArticulo.Article.Es_No_Avisar_Si_Precio_O_Uds_Cero = Origen.CampoLogico(38)
+        MiArticulo.Article.Es_Avisar_Modific_Precio_Peso = Origen.CampoLogico(220)
+        MiArticulo.Article.PVP1 = Origen.CampoDecimal(47)
+        MiArticulo.Article.PVP2 = Origen.CampoDecimal(48)
+        MiArticulo.Article.PVP3 = Origen.CampoDecimal(49)
+        MiArticulo.Article.PVP4 = Origen.CampoDecimal(50)
+        MiArticulo.Article.PVP5 = Origen.CampoDecimal(51)
+        MiArticulo.Article.Dto1 = Origen.CampoDecimal(52)
+        MiArticulo.Article.Dto2 = Origen.CampoDecimal(53)
+        MiArticulo.Article.Dto3 = Origen.CampoDecimal(54)
+        MiArticulo.Article.Dto4 = Origen.CampoDecimal(55)
+        MiArticulo.Article.Dto5 = Origen.CampoDecimal(56)
+        MiArticulo.Article.AplicarDtosDelArticuloEn_Combinados = False
+        MiArticulo.Article.AplicarDtosDelArticuloEn_Proporciones = False
+        MiArticulo.Article.AplicarDtosDelArticuloEn_Tyc = False
 
-        MiArticulo.Articulo.Por_Comision1 = Origen.CampoDecimal(72)
-        MiArticulo.Articulo.Por_Comision2 = Origen.CampoDecimal(73)
-        MiArticulo.Articulo.Por_Comision3 = Origen.CampoDecimal(74)
-        MiArticulo.Articulo.Por_Comision4 = Origen.CampoDecimal(75)
-        MiArticulo.Articulo.Por_Comision5 = Origen.CampoDecimal(76)
-        MiArticulo.Articulo.Descripcion_Proporcion_1 = Origen.CampoString(202)
-        MiArticulo.Articulo.Es_Activar_Proporcion_2 = Origen.CampoLogico(82)
-        MiArticulo.Articulo.Es_Activar_Proporcion_3 = Origen.CampoLogico(90)
-        MiArticulo.Articulo.Es_Activar_Proporcion_4 = Origen.CampoLogico(154)
-        MiArticulo.Articulo.Es_Activar_Proporcion_5 = Origen.CampoLogico(162)
-        MiArticulo.Articulo.Es_Activar_Proporcion_6 = Origen.CampoLogico(170)
-        MiArticulo.Articulo.Es_Activar_Proporcion_7 = Origen.CampoLogico(178)
-        MiArticulo.Articulo.Es_Activar_Proporcion_8 = Origen.CampoLogico(186)
-        MiArticulo.Articulo.Es_Activar_Proporcion_9 = Origen.CampoLogico(194)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_2 = Origen.CampoDecimal(89)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_3 = Origen.CampoDecimal(97)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_4 = Origen.CampoDecimal(161)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_5 = Origen.CampoDecimal(169)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_6 = Origen.CampoDecimal(177)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_7 = Origen.CampoDecimal(185)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_8 = Origen.CampoDecimal(193)
-        MiArticulo.Articulo.Cantidad_Descontar_Proporcion_9 = Origen.CampoDecimal(201)
-        MiArticulo.Articulo.Descripcion_Proporcion_2 = Origen.CampoString(83)
-        MiArticulo.Articulo.Descripcion_Proporcion_3 = Origen.CampoString(91)
-        MiArticulo.Articulo.Descripcion_Proporcion_4 = Origen.CampoString(155)
-        MiArticulo.Articulo.Descripcion_Proporcion_5 = Origen.CampoString(163)
-        MiArticulo.Articulo.Descripcion_Proporcion_6 = Origen.CampoString(171)
-        MiArticulo.Articulo.Descripcion_Proporcion_7 = Origen.CampoString(179)
-        MiArticulo.Articulo.Descripcion_Proporcion_8 = Origen.CampoString(187)
-        MiArticulo.Articulo.Descripcion_Proporcion_9 = Origen.CampoString(195)
-        MiArticulo.Articulo.PVP1_Proporcion_2 = Origen.CampoDecimal(84)
-        MiArticulo.Articulo.PVP1_Proporcion_3 = Origen.CampoDecimal(92)
-        MiArticulo.Articulo.PVP1_Proporcion_4 = Origen.CampoDecimal(156)
-        MiArticulo.Articulo.PVP1_Proporcion_5 = Origen.CampoDecimal(164)
-        MiArticulo.Articulo.PVP1_Proporcion_6 = Origen.CampoDecimal(172)
-        MiArticulo.Articulo.PVP1_Proporcion_7 = Origen.CampoDecimal(180)
-        MiArticulo.Articulo.PVP1_Proporcion_8 = Origen.CampoDecimal(188)
-        MiArticulo.Articulo.PVP1_Proporcion_9 = Origen.CampoDecimal(196)
-        MiArticulo.Articulo.PVP2_Proporcion_2 = Origen.CampoDecimal(85)
-        MiArticulo.Articulo.PVP2_Proporcion_3 = Origen.CampoDecimal(93)
-        MiArticulo.Articulo.PVP2_Proporcion_4 = Origen.CampoDecimal(157)
-        MiArticulo.Articulo.PVP2_Proporcion_5 = Origen.CampoDecimal(165)
-        MiArticulo.Articulo.PVP2_Proporcion_6 = Origen.CampoDecimal(173)
-        MiArticulo.Articulo.PVP2_Proporcion_7 = Origen.CampoDecimal(181)
-        MiArticulo.Articulo.PVP2_Proporcion_8 = Origen.CampoDecimal(189)
-        MiArticulo.Articulo.PVP2_Proporcion_9 = Origen.CampoDecimal(197)
-        MiArticulo.Articulo.PVP3_Proporcion_2 = Origen.CampoDecimal(86)
-        MiArticulo.Articulo.PVP3_Proporcion_3 = Origen.CampoDecimal(94)
-        MiArticulo.Articulo.PVP3_Proporcion_4 = Origen.CampoDecimal(158)
-        MiArticulo.Articulo.PVP3_Proporcion_5 = Origen.CampoDecimal(166)
-        MiArticulo.Articulo.PVP3_Proporcion_6 = Origen.CampoDecimal(174)
-        MiArticulo.Articulo.PVP3_Proporcion_7 = Origen.CampoDecimal(182)
-        MiArticulo.Articulo.PVP3_Proporcion_8 = Origen.CampoDecimal(190)
-        MiArticulo.Articulo.PVP3_Proporcion_9 = Origen.CampoDecimal(198)
-        MiArticulo.Articulo.PVP4_Proporcion_2 = Origen.CampoDecimal(87)
-        MiArticulo.Articulo.PVP4_Proporcion_3 = Origen.CampoDecimal(95)
-        MiArticulo.Articulo.PVP4_Proporcion_4 = Origen.CampoDecimal(159)
-        MiArticulo.Articulo.PVP4_Proporcion_5 = Origen.CampoDecimal(167)
-        MiArticulo.Articulo.PVP4_Proporcion_6 = Origen.CampoDecimal(175)
-        MiArticulo.Articulo.PVP4_Proporcion_7 = Origen.CampoDecimal(183)
-        MiArticulo.Articulo.PVP4_Proporcion_8 = Origen.CampoDecimal(191)
-        MiArticulo.Articulo.PVP4_Proporcion_9 = Origen.CampoDecimal(199)
-        MiArticulo.Articulo.PVP5_Proporcion_2 = Origen.CampoDecimal(88)
-        MiArticulo.Articulo.PVP5_Proporcion_3 = Origen.CampoDecimal(96)
-        MiArticulo.Articulo.PVP5_Proporcion_4 = Origen.CampoDecimal(160)
-        MiArticulo.Articulo.PVP5_Proporcion_5 = Origen.CampoDecimal(168)
-        MiArticulo.Articulo.PVP5_Proporcion_6 = Origen.CampoDecimal(176)
-        MiArticulo.Articulo.PVP5_Proporcion_7 = Origen.CampoDecimal(184)
-        MiArticulo.Articulo.PVP5_Proporcion_8 = Origen.CampoDecimal(192)
-        MiArticulo.Articulo.PVP5_Proporcion_9 = Origen.CampoDecimal(200)
-        MiArticulo.Articulo.Codigo_Perfil_Comentario = 1
-        MiArticulo.Articulo.PerfilComentarios_Jalsavelnda = 0
-        MiArticulo.Articulo.Articulo_Con_Alergias = False
-        MiArticulo.Articulo.Descripcion_Ampliada = ""
-        MiArticulo.Articulo.Descripcion_Adicional = ""
-        MiArticulo.Articulo.PerfilComentarios_SyleNex = 0
-        MiArticulo.Articulo.RutaGrafico_SyleNex = ""
-        MiArticulo.Articulo.NO_VenderComoInvitacion = False
-        MiArticulo.Articulo.Es_Combinable = Origen.CampoLogico(68)
-        MiArticulo.Articulo.Precio_Base_Combinado_1 = Origen.CampoDecimal(57)
-        MiArticulo.Articulo.Precio_Base_Combinado_2 = Origen.CampoDecimal(58)
-        MiArticulo.Articulo.Precio_Base_Combinado_3 = Origen.CampoDecimal(59)
-        MiArticulo.Articulo.Precio_Base_Combinado_4 = Origen.CampoDecimal(60)
-        MiArticulo.Articulo.Precio_Base_Combinado_5 = Origen.CampoDecimal(61)
-        MiArticulo.Articulo.Precio_Aux_Combinado_1 = Origen.CampoDecimal(62)
-        MiArticulo.Articulo.Precio_Aux_Combinado_2 = Origen.CampoDecimal(63)
-        MiArticulo.Articulo.Precio_Aux_Combinado_3 = Origen.CampoDecimal(64)
-        MiArticulo.Articulo.Precio_Aux_Combinado_4 = Origen.CampoDecimal(65)
-        MiArticulo.Articulo.Precio_Aux_Combinado_5 = Origen.CampoDecimal(66)
-        MiArticulo.Articulo.Es_Activar_Siempre_Combinado = Origen.CampoLogico(151)
-        MiArticulo.Articulo.Obligatoriedad_Combinado = Origen.CampoDecimal(136)
+        MiArticulo.Article.Por_Comision1 = Origen.CampoDecimal(72)
+        MiArticulo.Article.Por_Comision2 = Origen.CampoDecimal(73)
+        MiArticulo.Article.Por_Comision3 = Origen.CampoDecimal(74)
+        MiArticulo.Article.Por_Comision4 = Origen.CampoDecimal(75)
+        MiArticulo.Article.Por_Comision5 = Origen.CampoDecimal(76)
+        MiArticulo.Article.Descripcion_Proporcion_1 = Origen.CampoString(202)
+        MiArticulo.Article.Es_Activar_Proporcion_2 = Origen.CampoLogico(82)
+        MiArticulo.Article.Es_Activar_Proporcion_3 = Origen.CampoLogico(90)
+        MiArticulo.Article.Es_Activar_Proporcion_4 = Origen.CampoLogico(154)
+        MiArticulo.Article.Es_Activar_Proporcion_5 = Origen.CampoLogico(162)
+        MiArticulo.Article.Es_Activar_Proporcion_6 = Origen.CampoLogico(170)
+        MiArticulo.Article.Es_Activar_Proporcion_7 = Origen.CampoLogico(178)
+        MiArticulo.Article.Es_Activar_Proporcion_8 = Origen.CampoLogico(186)
+        MiArticulo.Article.Es_Activar_Proporcion_9 = Origen.CampoLogico(194)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_2 = Origen.CampoDecimal(89)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_3 = Origen.CampoDecimal(97)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_4 = Origen.CampoDecimal(161)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_5 = Origen.CampoDecimal(169)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_6 = Origen.CampoDecimal(177)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_7 = Origen.CampoDecimal(185)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_8 = Origen.CampoDecimal(193)
+        MiArticulo.Article.Cantidad_Descontar_Proporcion_9 = Origen.CampoDecimal(201)
+        MiArticulo.Article.Descripcion_Proporcion_2 = Origen.CampoString(83)
+        MiArticulo.Article.Descripcion_Proporcion_3 = Origen.CampoString(91)
+        MiArticulo.Article.Descripcion_Proporcion_4 = Origen.CampoString(155)
+        MiArticulo.Article.Descripcion_Proporcion_5 = Origen.CampoString(163)
+        MiArticulo.Article.Descripcion_Proporcion_6 = Origen.CampoString(171)
+        MiArticulo.Article.Descripcion_Proporcion_7 = Origen.CampoString(179)
+        MiArticulo.Article.Descripcion_Proporcion_8 = Origen.CampoString(187)
+        MiArticulo.Article.Descripcion_Proporcion_9 = Origen.CampoString(195)
+        MiArticulo.Article.PVP1_Proporcion_2 = Origen.CampoDecimal(84)
+        MiArticulo.Article.PVP1_Proporcion_3 = Origen.CampoDecimal(92)
+        MiArticulo.Article.PVP1_Proporcion_4 = Origen.CampoDecimal(156)
+        MiArticulo.Article.PVP1_Proporcion_5 = Origen.CampoDecimal(164)
+        MiArticulo.Article.PVP1_Proporcion_6 = Origen.CampoDecimal(172)
+        MiArticulo.Article.PVP1_Proporcion_7 = Origen.CampoDecimal(180)
+        MiArticulo.Article.PVP1_Proporcion_8 = Origen.CampoDecimal(188)
+        MiArticulo.Article.PVP1_Proporcion_9 = Origen.CampoDecimal(196)
+        MiArticulo.Article.PVP2_Proporcion_2 = Origen.CampoDecimal(85)
+        MiArticulo.Article.PVP2_Proporcion_3 = Origen.CampoDecimal(93)
+        MiArticulo.Article.PVP2_Proporcion_4 = Origen.CampoDecimal(157)
+        MiArticulo.Article.PVP2_Proporcion_5 = Origen.CampoDecimal(165)
+        MiArticulo.Article.PVP2_Proporcion_6 = Origen.CampoDecimal(173)
+        MiArticulo.Article.PVP2_Proporcion_7 = Origen.CampoDecimal(181)
+        MiArticulo.Article.PVP2_Proporcion_8 = Origen.CampoDecimal(189)
+        MiArticulo.Article.PVP2_Proporcion_9 = Origen.CampoDecimal(197)
+        MiArticulo.Article.PVP3_Proporcion_2 = Origen.CampoDecimal(86)
+        MiArticulo.Article.PVP3_Proporcion_3 = Origen.CampoDecimal(94)
+        MiArticulo.Article.PVP3_Proporcion_4 = Origen.CampoDecimal(158)
+        MiArticulo.Article.PVP3_Proporcion_5 = Origen.CampoDecimal(166)
+        MiArticulo.Article.PVP3_Proporcion_6 = Origen.CampoDecimal(174)
+        MiArticulo.Article.PVP3_Proporcion_7 = Origen.CampoDecimal(182)
+        MiArticulo.Article.PVP3_Proporcion_8 = Origen.CampoDecimal(190)
+        MiArticulo.Article.PVP3_Proporcion_9 = Origen.CampoDecimal(198)
+        MiArticulo.Article.PVP4_Proporcion_2 = Origen.CampoDecimal(87)
+        MiArticulo.Article.PVP4_Proporcion_3 = Origen.CampoDecimal(95)
+        MiArticulo.Article.PVP4_Proporcion_4 = Origen.CampoDecimal(159)
+        MiArticulo.Article.PVP4_Proporcion_5 = Origen.CampoDecimal(167)
+        MiArticulo.Article.PVP4_Proporcion_6 = Origen.CampoDecimal(175)
+        MiArticulo.Article.PVP4_Proporcion_7 = Origen.CampoDecimal(183)
+        MiArticulo.Article.PVP4_Proporcion_8 = Origen.CampoDecimal(191)
+        MiArticulo.Article.PVP4_Proporcion_9 = Origen.CampoDecimal(199)
+        MiArticulo.Article.PVP5_Proporcion_2 = Origen.CampoDecimal(88)
+        MiArticulo.Article.PVP5_Proporcion_3 = Origen.CampoDecimal(96)
+        MiArticulo.Article.PVP5_Proporcion_4 = Origen.CampoDecimal(160)
+        MiArticulo.Article.PVP5_Proporcion_5 = Origen.CampoDecimal(168)
+        MiArticulo.Article.PVP5_Proporcion_6 = Origen.CampoDecimal(176)
+        MiArticulo.Article.PVP5_Proporcion_7 = Origen.CampoDecimal(184)
+        MiArticulo.Article.PVP5_Proporcion_8 = Origen.CampoDecimal(192)
+        MiArticulo.Article.PVP5_Proporcion_9 = Origen.CampoDecimal(200)
+        MiArticulo.Article.Codigo_Perfil_Comentario = 1
+        MiArticulo.Article.PerfilComentarios_Jalsavelnda = 0
+        MiArticulo.Article.Articulo_Con_Alergias = False
+        MiArticulo.Article.Descripcion_Ampliada = ""
+        MiArticulo.Article.Descripcion_Adicional = ""
+        MiArticulo.Article.PerfilComentarios_SyleNex = 0
+        MiArticulo.Article.RutaGrafico_SyleNex = ""
+        MiArticulo.Article.NO_VenderComoInvitacion = False
+        MiArticulo.Article.Es_Combinable = Origen.CampoLogico(68)
+        MiArticulo.Article.Precio_Base_Combinado_1 = Origen.CampoDecimal(57)
+        MiArticulo.Article.Precio_Base_Combinado_2 = Origen.CampoDecimal(58)
+        MiArticulo.Article.Precio_Base_Combinado_3 = Origen.CampoDecimal(59)
+        MiArticulo.Article.Precio_Base_Combinado_4 = Origen.CampoDecimal(60)
+        MiArticulo.Article.Precio_Base_Combinado_5 = Origen.CampoDecimal(61)
+        MiArticulo.Article.Precio_Aux_Combinado_1 = Origen.CampoDecimal(62)
+        MiArticulo.Article.Precio_Aux_Combinado_2 = Origen.CampoDecimal(63)
+        MiArticulo.Article.Precio_Aux_Combinado_3 = Origen.CampoDecimal(64)
+        MiArticulo.Article.Precio_Aux_Combinado_4 = Origen.CampoDecimal(65)
+        MiArticulo.Article.Precio_Aux_Combinado_5 = Origen.CampoDecimal(66)
+        MiArticulo.Article.Es_Activar_Siempre_Combinado = Origen.CampoLogico(151)
+        MiArticulo.Article.Obligatoriedad_Combinado = Origen.CampoDecimal(136)
         ' This pass stores the value of column 121 as it comes, without the mapping used in the
         ' first pass.
-        MiArticulo.Articulo.Tipo_Asociacion_Combinado = Origen.CampoDecimal(121)
-        MiArticulo.Articulo.Codigo_Depto_Asoc_Combinado = Origen.CampoCodigo(120)
-        MiArticulo.Articulo.Es_Articulo_Con_Puntos = Origen.CampoLogico(124)
-        MiArticulo.Articulo.Puntos_Extra = Origen.CampoDecimal(125)
-        MiArticulo.Articulo.Puntos_Por_Cada_X_Importe = Origen.CampoDecimal(218)
-        MiArticulo.Articulo.Puntos_Regalar_Y_Puntos = Origen.CampoDecimal(219)
-        MiArticulo.Articulo.Es_Articulo_Regalo = Origen.CampoLogico(126)
-        MiArticulo.Articulo.Puntos_Necesarios_Articulo_Regalo = Origen.CampoDecimal(127)
-        MiArticulo.Articulo.Es_Modificado_Etiquetas = Origen.CampoLogico(81)
+        MiArticulo.Article.Tipo_Asociacion_Combinado = Origen.CampoDecimal(121)
+        MiArticulo.Article.Codigo_Depto_Asoc_Combinado = Origen.CampoCodigo(120)
+        MiArticulo.Article.Es_Articulo_Con_Puntos = Origen.CampoLogico(124)
+        MiArticulo.Article.Puntos_Extra = Origen.CampoDecimal(125)
+        MiArticulo.Article.Puntos_Por_Cada_X_Importe = Origen.CampoDecimal(218)
+        MiArticulo.Article.Puntos_Regalar_Y_Puntos = Origen.CampoDecimal(219)
+        MiArticulo.Article.Es_Articulo_Regalo = Origen.CampoLogico(126)
+        MiArticulo.Article.Puntos_Necesarios_Articulo_Regalo = Origen.CampoDecimal(127)
+        MiArticulo.Article.Es_Modificado_Etiquetas = Origen.CampoLogico(81)
 
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_1 = False
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_2 = False
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_3 = False
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_4 = False
-        MiArticulo.Articulo.Es_Modificado_Etiquetas_PrecioDto_5 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_1 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_2 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_3 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_4 = False
+        MiArticulo.Article.Es_Modificado_Etiquetas_PrecioDto_5 = False
 
-        MiArticulo.Articulo.FechaUltimaModificacion = zSQL.FechaMinima()
-        MiArticulo.Articulo.ActivarComentAuto = Origen.CampoLogico(223)
-        MiArticulo.Articulo.Precio_Modificable = Origen.CampoLogico(134)
-        MiArticulo.Articulo.Articulo_Inactivo = False
+        MiArticulo.Article.FechaUltimaModificacion = zSQL.FechaMinima()
+        MiArticulo.Article.ActivarComentAuto = Origen.CampoLogico(223)
+        MiArticulo.Article.Precio_Modificable = Origen.CampoLogico(134)
+        MiArticulo.Article.Articulo_Inactivo = False
 
         'Precios pactados
 
@@ -1180,25 +1180,25 @@ Partial Public Class ArticleImporter3
           If GeneraTarifaInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 1
             drTarifas.Linea = Contador
 
             If PreciosConIVA_1 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP1
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP1
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP1
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP1
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(52)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 1 del artículo " & Origen.CampoCodigo(1), 1)
@@ -1210,25 +1210,25 @@ Partial Public Class ArticleImporter3
           If Pvp2ComoInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 2
             drTarifas.Linea = Contador
 
             If PreciosConIVA_2 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP2
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP2
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP2
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP2
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(53)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 2 del artículo " & Origen.CampoCodigo(1), 1)
@@ -1241,25 +1241,25 @@ Partial Public Class ArticleImporter3
           If Pvp3ComoInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 3
             drTarifas.Linea = Contador
 
             If PreciosConIVA_3 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP3
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP3
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP3
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP3
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(54)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 3 del artículo " & Origen.CampoCodigo(1), 1)
@@ -1271,25 +1271,25 @@ Partial Public Class ArticleImporter3
           If Pvp4ComoInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 4
             drTarifas.Linea = Contador
 
             If PreciosConIVA_4 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP4
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP4
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP4
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP4
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(55)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 4 del artículo " & Origen.CampoCodigo(1), 1)
@@ -1301,25 +1301,25 @@ Partial Public Class ArticleImporter3
           If Pvp5ComoInsertada Then
             Contador = Contador + 1
             drTarifas = CType(MiArticulo.Lin(6).NewRow, DsArticulos.Articulos_TarifasFacturRow)
-            drTarifas.Codigo = MiArticulo.Articulo.Codigo
+            drTarifas.Codigo = MiArticulo.Article.Codigo
             drTarifas.Codigo_Tarifa = 5
             drTarifas.Linea = Contador
 
             If PreciosConIVA_5 Then
-              drTarifas.Precio_Con_IVA = MiArticulo.Articulo.PVP5
+              drTarifas.Precio_Con_IVA = MiArticulo.Article.PVP5
               drTarifas.Precio_Sin_IVA = 0
             Else
               drTarifas.Precio_Con_IVA = 0
-              drTarifas.Precio_Sin_IVA = MiArticulo.Articulo.PVP5
+              drTarifas.Precio_Sin_IVA = MiArticulo.Article.PVP5
             End If
 
             drTarifas.Dto1 = Origen.CampoDecimal(56)
             drTarifas.Dto2 = 0
-            drTarifas.Comision1 = MiArticulo.Articulo.Por_Comision1
-            drTarifas.Comision2 = MiArticulo.Articulo.Por_Comision2
-            drTarifas.Comision3 = MiArticulo.Articulo.Por_Comision3
-            drTarifas.Comision4 = MiArticulo.Articulo.Por_Comision4
-            drTarifas.Comision5 = MiArticulo.Articulo.Por_Comision5
+            drTarifas.Comision1 = MiArticulo.Article.Por_Comision1
+            drTarifas.Comision2 = MiArticulo.Article.Por_Comision2
+            drTarifas.Comision3 = MiArticulo.Article.Por_Comision3
+            drTarifas.Comision4 = MiArticulo.Article.Por_Comision4
+            drTarifas.Comision5 = MiArticulo.Article.Por_Comision5
 
             If drTarifas.HasErrors Then
               WriteLog("Revisar Tarifa 5 del artículo " & Origen.CampoCodigo(1), 1)
@@ -1329,147 +1329,147 @@ Partial Public Class ArticleImporter3
           End If
         End If
 
-        MiArticulo.Articulo.Descrip_Etiqueta_2 = ""
-        MiArticulo.Articulo.Descrip_Etiqueta_3 = ""
-        MiArticulo.Articulo.Descripcion_Cocina = Origen.CampoString(2)
-        MiArticulo.Articulo.Descripcion_Graf_Lin_3 = ""
-        MiArticulo.Articulo.Libre1 = False
-        MiArticulo.Articulo.Libre2 = False
-        MiArticulo.Articulo.Libre3 = False
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_2 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_3 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_4 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_5 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_6 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_7 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_8 = 0
-        MiArticulo.Articulo.PLU_Descontar_Proporcion_9 = 0
-        MiArticulo.Articulo.Activar_Coste_Manual_En_Ventas = False
-        MiArticulo.Articulo.Coste_Manual = 0
-        MiArticulo.Articulo.Fecha_Inicial_Oferta = zSQL.FechaMinima()
-        MiArticulo.Articulo.Fecha_Final_Oferta = zSQL.FechaMinima()
-        MiArticulo.Articulo.Tipo_Oferta_Activa = 0
-        MiArticulo.Articulo.Oferta1_Precio = 0
-        MiArticulo.Articulo.Oferta1_Dto = 0
-        MiArticulo.Articulo.Oferta2_Cada_x_Uds = 0
-        MiArticulo.Articulo.Oferta2_TipoPrecio_Primeras = 0
-        MiArticulo.Articulo.Oferta2_x_Uds_Regalo = 0
-        MiArticulo.Articulo.Oferta2_Plu_Regalo = 0
-        MiArticulo.Articulo.Oferta2_Dep_Regalo = 0
-        MiArticulo.Articulo.Oferta2_Descrip_Regalo = ""
-        MiArticulo.Articulo.Oferta3_Primeras_x_Uds = 0
-        MiArticulo.Articulo.Oferta3_TipoPrecio_Primeras = 0
-        MiArticulo.Articulo.Oferta3_Precio_Primeras = 0
-        MiArticulo.Articulo.Oferta3_Siguientes_x_Uds = 0
-        MiArticulo.Articulo.Oferta3_Precio_Siguientes = 0
-        MiArticulo.Articulo.Oferta4_Cada_x_Uds = 0
-        MiArticulo.Articulo.Oferta4_Precio = 0
-        MiArticulo.Articulo.Oferta5_Desde_x_Uds_1 = 0
-        MiArticulo.Articulo.Oferta5_Hasta_x_Uds_1 = 0
-        MiArticulo.Articulo.Oferta5_Precio_1 = 0
-        MiArticulo.Articulo.Oferta5_Descuento_1 = 0
-        MiArticulo.Articulo.Oferta5_Desde_x_Uds_2 = 0
-        MiArticulo.Articulo.Oferta5_Hasta_x_Uds_2 = 0
-        MiArticulo.Articulo.Oferta5_Precio_2 = 0
-        MiArticulo.Articulo.Oferta5_Descuento_2 = 0
-        MiArticulo.Articulo.Oferta5_Desde_x_Uds_3 = 0
-        MiArticulo.Articulo.Oferta5_Hasta_x_Uds_3 = 0
-        MiArticulo.Articulo.Oferta5_Precio_3 = 0
-        MiArticulo.Articulo.Oferta5_Descuento_3 = 0
-        MiArticulo.Articulo.Oferta5_Desde_x_Uds_4 = 0
-        MiArticulo.Articulo.Oferta5_Hasta_x_Uds_4 = 0
-        MiArticulo.Articulo.Oferta5_Precio_4 = 0
-        MiArticulo.Articulo.Oferta5_Descuento_4 = 0
-        MiArticulo.Articulo.Prefijo_Texto_Oferta = ""
-        MiArticulo.Articulo.Descripcion_Combinado = Origen.CampoString(42)
-        MiArticulo.Articulo.Es_PlatoDeMenu = False
-        MiArticulo.Articulo.CodigoAsocMenu = 0
-        MiArticulo.Articulo.CodigoAsocPack = 0
-        MiArticulo.Articulo.CodigoAsocFastFood = 0
-        MiArticulo.Articulo.CodigoAsocSugerencias = 0
-        MiArticulo.Articulo.Descripcion_Combinado = Origen.CampoString(42)
+        MiArticulo.Article.Descrip_Etiqueta_2 = ""
+        MiArticulo.Article.Descrip_Etiqueta_3 = ""
+        MiArticulo.Article.Descripcion_Cocina = Origen.CampoString(2)
+        MiArticulo.Article.Descripcion_Graf_Lin_3 = ""
+        MiArticulo.Article.Libre1 = False
+        MiArticulo.Article.Libre2 = False
+        MiArticulo.Article.Libre3 = False
+        MiArticulo.Article.PLU_Descontar_Proporcion_2 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_3 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_4 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_5 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_6 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_7 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_8 = 0
+        MiArticulo.Article.PLU_Descontar_Proporcion_9 = 0
+        MiArticulo.Article.Activar_Coste_Manual_En_Ventas = False
+        MiArticulo.Article.Coste_Manual = 0
+        MiArticulo.Article.Fecha_Inicial_Oferta = zSQL.FechaMinima()
+        MiArticulo.Article.Fecha_Final_Oferta = zSQL.FechaMinima()
+        MiArticulo.Article.Tipo_Oferta_Activa = 0
+        MiArticulo.Article.Oferta1_Precio = 0
+        MiArticulo.Article.Oferta1_Dto = 0
+        MiArticulo.Article.Oferta2_Cada_x_Uds = 0
+        MiArticulo.Article.Oferta2_TipoPrecio_Primeras = 0
+        MiArticulo.Article.Oferta2_x_Uds_Regalo = 0
+        MiArticulo.Article.Oferta2_Plu_Regalo = 0
+        MiArticulo.Article.Oferta2_Dep_Regalo = 0
+        MiArticulo.Article.Oferta2_Descrip_Regalo = ""
+        MiArticulo.Article.Oferta3_Primeras_x_Uds = 0
+        MiArticulo.Article.Oferta3_TipoPrecio_Primeras = 0
+        MiArticulo.Article.Oferta3_Precio_Primeras = 0
+        MiArticulo.Article.Oferta3_Siguientes_x_Uds = 0
+        MiArticulo.Article.Oferta3_Precio_Siguientes = 0
+        MiArticulo.Article.Oferta4_Cada_x_Uds = 0
+        MiArticulo.Article.Oferta4_Precio = 0
+        MiArticulo.Article.Oferta5_Desde_x_Uds_1 = 0
+        MiArticulo.Article.Oferta5_Hasta_x_Uds_1 = 0
+        MiArticulo.Article.Oferta5_Precio_1 = 0
+        MiArticulo.Article.Oferta5_Descuento_1 = 0
+        MiArticulo.Article.Oferta5_Desde_x_Uds_2 = 0
+        MiArticulo.Article.Oferta5_Hasta_x_Uds_2 = 0
+        MiArticulo.Article.Oferta5_Precio_2 = 0
+        MiArticulo.Article.Oferta5_Descuento_2 = 0
+        MiArticulo.Article.Oferta5_Desde_x_Uds_3 = 0
+        MiArticulo.Article.Oferta5_Hasta_x_Uds_3 = 0
+        MiArticulo.Article.Oferta5_Precio_3 = 0
+        MiArticulo.Article.Oferta5_Descuento_3 = 0
+        MiArticulo.Article.Oferta5_Desde_x_Uds_4 = 0
+        MiArticulo.Article.Oferta5_Hasta_x_Uds_4 = 0
+        MiArticulo.Article.Oferta5_Precio_4 = 0
+        MiArticulo.Article.Oferta5_Descuento_4 = 0
+        MiArticulo.Article.Prefijo_Texto_Oferta = ""
+        MiArticulo.Article.Descripcion_Combinado = Origen.CampoString(42)
+        MiArticulo.Article.Es_PlatoDeMenu = False
+        MiArticulo.Article.CodigoAsocMenu = 0
+        MiArticulo.Article.CodigoAsocPack = 0
+        MiArticulo.Article.CodigoAsocFastFood = 0
+        MiArticulo.Article.CodigoAsocSugerencias = 0
+        MiArticulo.Article.Descripcion_Combinado = Origen.CampoString(42)
         ' Unlike the first pass, UltimaFechaUPC here takes the current time.
-        MiArticulo.Articulo.UltimaFechaUPC = Date.Now()
-        MiArticulo.Articulo.Codigo_Maxipantalla_Asoc_Combinado = Origen.CampoCodigo(132)
-        MiArticulo.Articulo.SDO_Por_Cada_Unidad = 0
-        MiArticulo.Articulo.SDO_Aplicar_x_Unidades = 0
-        MiArticulo.Articulo.SDO_Tipo_Aplicar = 0
-        MiArticulo.Articulo.SDO_Plu_Aplicar = 0
-        MiArticulo.Articulo.SDO_Depar_Aplicar = 0
-        MiArticulo.Articulo.SDO_Tipo_Precio_Aplicar = 0
-        MiArticulo.Articulo.SDO_Desc_Texto_Oferta = ""
-        MiArticulo.Articulo.CodigoAsocPerfilSuplementos = 0
-        MiArticulo.Articulo.PerfilSuplementos_Jalsavelnda = 0
-        MiArticulo.Articulo.Articulo_Entrada = False
-        MiArticulo.Articulo.Comentario_TipoEntrada1 = ""
-        MiArticulo.Articulo.Comentario_TipoEntrada2 = ""
-        MiArticulo.Articulo.Comentario_TipoEntrada3 = ""
-        MiArticulo.Articulo.Adulto_Menos = 0
-        MiArticulo.Articulo.Tipo_Precio_Consumicion = 0
-        MiArticulo.Articulo.Numero_Consumiciones_Entrada = 0
-        MiArticulo.Articulo.Articulo_Apto_Menores = False
-        MiArticulo.Articulo.Articulo_Con_Num_Serie = False
-        MiArticulo.Articulo.Pedir_Relaciones_Publicas = False
-        MiArticulo.Articulo.Opcion_Impresion_Entradas = 1
-        MiArticulo.Articulo.Opcion_Impresion_Consumiciones = 1
-        MiArticulo.Articulo.Disenyo_Entradas = ""
-        MiArticulo.Articulo.Disenyo_Consumiciones = ""
-        MiArticulo.Articulo.Es_Guardarropa = False
-        MiArticulo.Articulo.Numero_Prendas = 0
-        MiArticulo.Articulo.Num_Impresiones_Guardarropa = 0
-        MiArticulo.Articulo.Codigo_ConfigGuardarropa = 0
-        MiArticulo.Articulo.Articulo_Trazabilidad = False
-        MiArticulo.Articulo.Perfil_Trazabilidad = 0
-        MiArticulo.Articulo.Codigo_Marca = Marca
-        MiArticulo.Articulo.Codigo_TipoArticulo = TipoArticulo
-        MiArticulo.Articulo.Bloqueo_Compras = False
-        MiArticulo.Articulo.Motivo_Bloqueo_Compras = ""
-        MiArticulo.Articulo.Bloqueo_Ventas = False
-        MiArticulo.Articulo.Motivo_Bloqueo_Ventas = ""
-        MiArticulo.Articulo.Observaciones_Factur = ""
+        MiArticulo.Article.UltimaFechaUPC = Date.Now()
+        MiArticulo.Article.Codigo_Maxipantalla_Asoc_Combinado = Origen.CampoCodigo(132)
+        MiArticulo.Article.SDO_Por_Cada_Unidad = 0
+        MiArticulo.Article.SDO_Aplicar_x_Unidades = 0
+        MiArticulo.Article.SDO_Tipo_Aplicar = 0
+        MiArticulo.Article.SDO_Plu_Aplicar = 0
+        MiArticulo.Article.SDO_Depar_Aplicar = 0
+        MiArticulo.Article.SDO_Tipo_Precio_Aplicar = 0
+        MiArticulo.Article.SDO_Desc_Texto_Oferta = ""
+        MiArticulo.Article.CodigoAsocPerfilSuplementos = 0
+        MiArticulo.Article.PerfilSuplementos_Jalsavelnda = 0
+        MiArticulo.Article.Articulo_Entrada = False
+        MiArticulo.Article.Comentario_TipoEntrada1 = ""
+        MiArticulo.Article.Comentario_TipoEntrada2 = ""
+        MiArticulo.Article.Comentario_TipoEntrada3 = ""
+        MiArticulo.Article.Adulto_Menos = 0
+        MiArticulo.Article.Tipo_Precio_Consumicion = 0
+        MiArticulo.Article.Numero_Consumiciones_Entrada = 0
+        MiArticulo.Article.Articulo_Apto_Menores = False
+        MiArticulo.Article.Articulo_Con_Num_Serie = False
+        MiArticulo.Article.Pedir_Relaciones_Publicas = False
+        MiArticulo.Article.Opcion_Impresion_Entradas = 1
+        MiArticulo.Article.Opcion_Impresion_Consumiciones = 1
+        MiArticulo.Article.Disenyo_Entradas = ""
+        MiArticulo.Article.Disenyo_Consumiciones = ""
+        MiArticulo.Article.Es_Guardarropa = False
+        MiArticulo.Article.Numero_Prendas = 0
+        MiArticulo.Article.Num_Impresiones_Guardarropa = 0
+        MiArticulo.Article.Codigo_ConfigGuardarropa = 0
+        MiArticulo.Article.Articulo_Trazabilidad = False
+        MiArticulo.Article.Perfil_Trazabilidad = 0
+        MiArticulo.Article.Codigo_Marca = Marca
+        MiArticulo.Article.Codigo_TipoArticulo = TipoArticulo
+        MiArticulo.Article.Bloqueo_Compras = False
+        MiArticulo.Article.Motivo_Bloqueo_Compras = ""
+        MiArticulo.Article.Bloqueo_Ventas = False
+        MiArticulo.Article.Motivo_Bloqueo_Ventas = ""
+        MiArticulo.Article.Observaciones_Factur = ""
 
         If Origen.CampoDecimal(27) = 2 OrElse Origen.CampoDecimal(27) = 3 Then
-          MiArticulo.Articulo.Es_Articulo_Vendible_TPV = True
+          MiArticulo.Article.Es_Articulo_Vendible_TPV = True
         Else
-          MiArticulo.Articulo.Es_Articulo_Vendible_TPV = False
+          MiArticulo.Article.Es_Articulo_Vendible_TPV = False
         End If
 
-        MiArticulo.Articulo.Es_Articulo_Vendible_Gestion = AppConfiguration.IsManagementEdition()
+        MiArticulo.Article.Es_Articulo_Vendible_Gestion = AppConfiguration.IsManagementEdition()
 
-        MiArticulo.Articulo.PuntoVerde_Por_Importe_Porcentaje = 0
-        MiArticulo.Articulo.PuntoVerde_Importe = 0
-        MiArticulo.Articulo.PuntoVerde_Porcentaje = 0
-        MiArticulo.Articulo.PuntoVerde_IncluirEnElPrecio = False
-        MiArticulo.Articulo.Articulo_Web = False
-        MiArticulo.Articulo.ArticuloDestacable_Web = False
-        MiArticulo.Articulo.Producto_Outlet = False
-        MiArticulo.Articulo.KeyWords = ""
-        MiArticulo.Articulo.Cuenta_PGC_Compras = ""
-        MiArticulo.Articulo.Cuenta_PGC_Ventas = ""
-        MiArticulo.Articulo.NO_VenderComoInvitacion = False
-        MiArticulo.Articulo.CodigoAsocTratamiento = 0
-        MiArticulo.Articulo.CodigoAsocBono = 0
+        MiArticulo.Article.PuntoVerde_Por_Importe_Porcentaje = 0
+        MiArticulo.Article.PuntoVerde_Importe = 0
+        MiArticulo.Article.PuntoVerde_Porcentaje = 0
+        MiArticulo.Article.PuntoVerde_IncluirEnElPrecio = False
+        MiArticulo.Article.Articulo_Web = False
+        MiArticulo.Article.ArticuloDestacable_Web = False
+        MiArticulo.Article.Producto_Outlet = False
+        MiArticulo.Article.KeyWords = ""
+        MiArticulo.Article.Cuenta_PGC_Compras = ""
+        MiArticulo.Article.Cuenta_PGC_Ventas = ""
+        MiArticulo.Article.NO_VenderComoInvitacion = False
+        MiArticulo.Article.CodigoAsocTratamiento = 0
+        MiArticulo.Article.CodigoAsocBono = 0
 
         If AppConfiguration.IsOneEdition() Then
-          If ServiceDepartments.Contains(MiArticulo.Articulo.Cod_Depto_Venta) Then
-            MiArticulo.Articulo.Producto_Servicio = 1
+          If ServiceDepartments.Contains(MiArticulo.Article.Cod_Depto_Venta) Then
+            MiArticulo.Article.Producto_Servicio = 1
           Else
-            MiArticulo.Articulo.Producto_Servicio = 2
+            MiArticulo.Article.Producto_Servicio = 2
           End If
         Else
           'Booking
-          MiArticulo.Articulo.Producto_Servicio = 1
+          MiArticulo.Article.Producto_Servicio = 1
         End If
 
         'Tambien establecemos que el regimen de iva es el de por defecto
-        MiArticulo.Articulo.RegimenIvaForzado = -1
+        MiArticulo.Article.RegimenIvaForzado = -1
 
         ' This uses the same retry scheme as the first pass, plus recovery for Es_Escandallado.
         ' Only the IVA, screen, family and subfamily codes get fallbacks here. A rejected supplier
         ' or sales department falls to the Case Else branch, and the article is skipped.
         While Not MiArticulo.Grabar(False, True, True, True)
 
-          Dim ListaColumnas() As DataColumn = MiArticulo.Articulo.GetColumnsInError()
+          Dim ListaColumnas() As DataColumn = MiArticulo.Article.GetColumnsInError()
           Dim ColumnaError As DataColumn
 
           If ListaColumnas.Length > 0 Then
@@ -1477,39 +1477,39 @@ Partial Public Class ArticleImporter3
               Select Case ColumnaError.ColumnName
                 Case "Cod_IVA_Compra"
                   WriteLog("Código de Iva Compra " & Origen.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.Cod_IVA_Compra = 99
+                  MiArticulo.Article.Cod_IVA_Compra = 99
                 Case "Codigo_IVA_Venta"
                   WriteLog("Código de Iva Venta  " & Origen.CampoCodigo(67) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.Codigo_IVA_Venta = 99
+                  MiArticulo.Article.Codigo_IVA_Venta = 99
                 Case "Codigo_Maxipantalla_Asoc_Combinado"
                   WriteLog("Código de Maxipantalla  " & Origen.CampoCodigo(132) & " inexistente, se configurará codigo 0", 1)
-                  MiArticulo.Articulo.Codigo_Maxipantalla_Asoc_Combinado = 0
+                  MiArticulo.Article.Codigo_Maxipantalla_Asoc_Combinado = 0
                 ' This recovers from a rejected recipe flag. If there are units above zero but no
                 ' accepted recipe lines, the units are cleared first. With zero units, the flag is
                 ' dropped and the type goes back to 1 when there are no lines; when lines exist,
                 ' units are set to 1 instead. Example: 0 units with 3 accepted lines gives
                 ' Uds_Escandalladas 1 and another save attempt.
                 Case "Es_Escandallado"
-                  If MiArticulo.Articulo.Uds_Escandalladas > 0 AndAlso LineaCont = 0 Then
-                    MiArticulo.Articulo.Uds_Escandalladas = 0
+                  If MiArticulo.Article.Uds_Escandalladas > 0 AndAlso LineaCont = 0 Then
+                    MiArticulo.Article.Uds_Escandalladas = 0
                   End If
-                  If MiArticulo.Articulo.Uds_Escandalladas = 0 Then
+                  If MiArticulo.Article.Uds_Escandalladas = 0 Then
                     If LineaCont = 0 Then
-                      MiArticulo.Articulo.Es_Escandallado = False
-                      MiArticulo.Articulo.Tipo_Escandallo = 1
-                      MiArticulo.Articulo.Es_Autoescandallado = False
+                      MiArticulo.Article.Es_Escandallado = False
+                      MiArticulo.Article.Tipo_Escandallo = 1
+                      MiArticulo.Article.Es_Autoescandallado = False
                     Else
-                      MiArticulo.Articulo.Uds_Escandalladas = 1
+                      MiArticulo.Article.Uds_Escandalladas = 1
                     End If
                     WriteLog("Revisar escandallo del artículo " & Origen.CampoCodigo(1), 1)
                   End If
                 Case "Uds_Escandalladas"
                 Case "CodFamilia"
                   WriteLog("Código de Familia  " & Origen.CampoCodigo(3) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.CodFamilia = 99
+                  MiArticulo.Article.CodFamilia = 99
                 Case "CodSubfamilia"
                   WriteLog("Código de SubFamilia  " & Origen.CampoCodigo(4) & " inexistente. Se configurará código 99", 1)
-                  MiArticulo.Articulo.CodSubfamilia = 99
+                  MiArticulo.Article.CodSubfamilia = 99
                 Case Else
                   Dim Mensaje As String = String.Format("Tabla {0} código {1} no generado. Error en columna {2}: {3}", ColumnaError.Table.TableName, Origen.CampoCodigo(1), ColumnaError.ColumnName, MiArticulo.CadenaExcepcion)
                   WriteLog(Mensaje, 2)

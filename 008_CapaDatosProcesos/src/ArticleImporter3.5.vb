@@ -170,7 +170,7 @@ Partial Public Class ArticleImporter3
             ' Only an existing article with the header code gets linked. If the code is not found,
             ' nothing is linked and nothing is logged.
             If Articulos.Leer(CabeceraFastFood.CampoCodigo(1, 0)) Then
-                Articulos.Articulo.CodigoAsocFastFood = Contador
+                Articulos.Article.CodigoAsocFastFood = Contador
                 If Not Articulos.Grabar(False, True, True, True) Then
                     AnotarLog("Artículo Fastfood " & CabeceraFastFood.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
                 End If
@@ -230,7 +230,7 @@ Partial Public Class ArticleImporter3
             ' are never cached, so every line that uses them is read again and deleted.
             If Not Articulos_Lleidos.Contains(CabeceraMEnu_linea.CampoCodigo(2, 0)) Then
                 If Articulos.Leer(CabeceraMEnu_linea.CampoCodigo(2, 0)) Then
-                    Articulos.Articulo.Es_PlatoDeMenu = True
+                    Articulos.Article.Es_PlatoDeMenu = True
                     If Not Articulos.Grabar(False, True, True, True) Then
                         AnotarLog("Articulo " & CabeceraMEnu_linea.CampoCodigo(2, 0) & " incorrecto, no se importará", 1)
                         ' Select returns a snapshot array, so deleting inside the loop is allowed.
@@ -432,7 +432,7 @@ Partial Public Class ArticleImporter3
             ContadorLin = 0
 
             If Articulos.Leer(CabeceraMEnu.CampoCodigo(1, 0)) Then
-                Articulos.Articulo.CodigoAsocMenu = Contador
+                Articulos.Article.CodigoAsocMenu = Contador
                 If Not Articulos.Grabar(False, True, True, True) Then
                     AnotarLog("Artículo Menu " & CabeceraMEnu.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
                 End If
@@ -560,7 +560,7 @@ Partial Public Class ArticleImporter3
             ' The article whose code matches the pack header gets the pack number. A missing
             ' article is skipped without a log entry.
             If Articulos.Leer(CabeceraPIp.CampoCodigo(1, 0)) Then
-                Articulos.Articulo.CodigoAsocPack = Contador
+                Articulos.Article.CodigoAsocPack = Contador
                 If Not Articulos.Grabar(False, True, True, True) Then
                     AnotarLog("Artículo Pack " & CabeceraPIp.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
                 End If

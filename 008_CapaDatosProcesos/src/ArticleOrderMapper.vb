@@ -869,21 +869,21 @@ Public Class ArticleOrderMapper
             .Proportion2PluDiscount = drPlu.Proportion2PluDiscount
             ' A description is looked up for each proportion PLU, inactive proportions included,
             ' which means eight lookups per article.
-            .Proportion2PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion2PluDiscount)
+            .Proportion2PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion2PluDiscount)
             .Proportion3PluDiscount = drPlu.Proportion3PluDiscount
-            .Proportion3PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion3PluDiscount)
+            .Proportion3PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion3PluDiscount)
             .Proportion4PluDiscount = drPlu.Proportion4PluDiscount
-            .Proportion4PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion4PluDiscount)
+            .Proportion4PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion4PluDiscount)
             .Proportion5PluDiscount = drPlu.Proportion5PluDiscount
-            .Proportion5PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion5PluDiscount)
+            .Proportion5PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion5PluDiscount)
             .Proportion6PluDiscount = drPlu.Proportion6PluDiscount
-            .Proportion6PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion6PluDiscount)
+            .Proportion6PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion6PluDiscount)
             .Proportion7PluDiscount = drPlu.Proportion7PluDiscount
-            .Proportion7PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion7PluDiscount)
+            .Proportion7PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion7PluDiscount)
             .Proportion8PluDiscount = drPlu.Proportion8PluDiscount
-            .Proportion8PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion8PluDiscount)
+            .Proportion8PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion8PluDiscount)
             .Proportion9PluDiscount = drPlu.Proportion9PluDiscount
-            .Proportion9PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion9PluDiscount)
+            .Proportion9PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion9PluDiscount)
 
             .ApplyDiscountsInProp = drPlu.ApplyDiscountsInProp
 

@@ -72,7 +72,7 @@ Partial Public Class ArticleSynchronizer
             Exit Sub
         End If
 
-        desc_art = val_art.Cabecera.Descripcion
+        desc_art = val_art.Article.Descripcion
 
         If aux.ArticlesData.Dct1 < 0 OrElse aux.ArticlesData.Dct1 > 99.99 Then
             hayError_dto1 = 1
@@ -132,85 +132,85 @@ Partial Public Class ArticleSynchronizer
             ' Every price band from 1 to 5 and every proportion from 2 to 9 is overwritten from
             ' the input, so whatever value the input holds, including 0, replaces the stored one.
             ' Only three sales prices and three sales discounts exist.
-            val_art.Cabecera.PVP1 = .Price1
-            val_art.Cabecera.PVP2 = .Price2
-            val_art.Cabecera.PVP3 = .Price3
-            val_art.Cabecera.PVP4 = .Price4
-            val_art.Cabecera.PVP5 = .Price5
+            val_art.Article.PVP1 = .Price1
+            val_art.Article.PVP2 = .Price2
+            val_art.Article.PVP3 = .Price3
+            val_art.Article.PVP4 = .Price4
+            val_art.Article.PVP5 = .Price5
 
-            val_art.Cabecera.Dto1 = .Dct1
-            val_art.Cabecera.Dto2 = .Dct2
-            val_art.Cabecera.Dto3 = .Dct3
-            val_art.Cabecera.Dto4 = .Dct4
-            val_art.Cabecera.Dto5 = .Dct5
+            val_art.Article.Dto1 = .Dct1
+            val_art.Article.Dto2 = .Dct2
+            val_art.Article.Dto3 = .Dct3
+            val_art.Article.Dto4 = .Dct4
+            val_art.Article.Dto5 = .Dct5
 
-            val_art.Cabecera.Precio_Base_Combinado_1 = .CombBasePrice1
-            val_art.Cabecera.Precio_Base_Combinado_2 = .CombBasePrice2
-            val_art.Cabecera.Precio_Base_Combinado_3 = .CombBasePrice3
-            val_art.Cabecera.Precio_Base_Combinado_4 = .CombBasePrice4
-            val_art.Cabecera.Precio_Base_Combinado_5 = .CombBasePrice5
+            val_art.Article.Precio_Base_Combinado_1 = .CombBasePrice1
+            val_art.Article.Precio_Base_Combinado_2 = .CombBasePrice2
+            val_art.Article.Precio_Base_Combinado_3 = .CombBasePrice3
+            val_art.Article.Precio_Base_Combinado_4 = .CombBasePrice4
+            val_art.Article.Precio_Base_Combinado_5 = .CombBasePrice5
 
-            val_art.Cabecera.Precio_Aux_Combinado_1 = .CombAuxPrice1
-            val_art.Cabecera.Precio_Aux_Combinado_2 = .CombAuxPrice2
-            val_art.Cabecera.Precio_Aux_Combinado_3 = .CombAuxPrice3
-            val_art.Cabecera.Precio_Aux_Combinado_4 = .CombAuxPrice4
-            val_art.Cabecera.Precio_Aux_Combinado_5 = .CombAuxPrice5
+            val_art.Article.Precio_Aux_Combinado_1 = .CombAuxPrice1
+            val_art.Article.Precio_Aux_Combinado_2 = .CombAuxPrice2
+            val_art.Article.Precio_Aux_Combinado_3 = .CombAuxPrice3
+            val_art.Article.Precio_Aux_Combinado_4 = .CombAuxPrice4
+            val_art.Article.Precio_Aux_Combinado_5 = .CombAuxPrice5
 
-            val_art.Cabecera.PVP1_Proporcion_2 = .Proportion2Price1
-            val_art.Cabecera.PVP2_Proporcion_2 = .Proportion2Price2
-            val_art.Cabecera.PVP3_Proporcion_2 = .Proportion2Price3
-            val_art.Cabecera.PVP4_Proporcion_2 = .Proportion2Price4
-            val_art.Cabecera.PVP5_Proporcion_2 = .Proportion2Price5
+            val_art.Article.PVP1_Proporcion_2 = .Proportion2Price1
+            val_art.Article.PVP2_Proporcion_2 = .Proportion2Price2
+            val_art.Article.PVP3_Proporcion_2 = .Proportion2Price3
+            val_art.Article.PVP4_Proporcion_2 = .Proportion2Price4
+            val_art.Article.PVP5_Proporcion_2 = .Proportion2Price5
 
-            val_art.Cabecera.PVP1_Proporcion_3 = .Proportion3Price1
-            val_art.Cabecera.PVP2_Proporcion_3 = .Proportion3Price2
-            val_art.Cabecera.PVP3_Proporcion_3 = .Proportion3Price3
-            val_art.Cabecera.PVP4_Proporcion_3 = .Proportion3Price4
-            val_art.Cabecera.PVP5_Proporcion_3 = .Proportion3Price5
+            val_art.Article.PVP1_Proporcion_3 = .Proportion3Price1
+            val_art.Article.PVP2_Proporcion_3 = .Proportion3Price2
+            val_art.Article.PVP3_Proporcion_3 = .Proportion3Price3
+            val_art.Article.PVP4_Proporcion_3 = .Proportion3Price4
+            val_art.Article.PVP5_Proporcion_3 = .Proportion3Price5
 
-            val_art.Cabecera.PVP1_Proporcion_4 = .Proportion4Price1
-            val_art.Cabecera.PVP2_Proporcion_4 = .Proportion4Price2
-            val_art.Cabecera.PVP3_Proporcion_4 = .Proportion4Price3
-            val_art.Cabecera.PVP4_Proporcion_4 = .Proportion4Price4
-            val_art.Cabecera.PVP5_Proporcion_4 = .Proportion4Price5
+            val_art.Article.PVP1_Proporcion_4 = .Proportion4Price1
+            val_art.Article.PVP2_Proporcion_4 = .Proportion4Price2
+            val_art.Article.PVP3_Proporcion_4 = .Proportion4Price3
+            val_art.Article.PVP4_Proporcion_4 = .Proportion4Price4
+            val_art.Article.PVP5_Proporcion_4 = .Proportion4Price5
 
-            val_art.Cabecera.PVP1_Proporcion_5 = .Proportion5Price1
-            val_art.Cabecera.PVP2_Proporcion_5 = .Proportion5Price2
-            val_art.Cabecera.PVP3_Proporcion_5 = .Proportion5Price3
-            val_art.Cabecera.PVP4_Proporcion_5 = .Proportion5Price4
-            val_art.Cabecera.PVP5_Proporcion_5 = .Proportion5Price5
+            val_art.Article.PVP1_Proporcion_5 = .Proportion5Price1
+            val_art.Article.PVP2_Proporcion_5 = .Proportion5Price2
+            val_art.Article.PVP3_Proporcion_5 = .Proportion5Price3
+            val_art.Article.PVP4_Proporcion_5 = .Proportion5Price4
+            val_art.Article.PVP5_Proporcion_5 = .Proportion5Price5
 
-            val_art.Cabecera.PVP1_Proporcion_6 = .Proportion6Price1
-            val_art.Cabecera.PVP2_Proporcion_6 = .Proportion6Price2
-            val_art.Cabecera.PVP3_Proporcion_6 = .Proportion6Price3
-            val_art.Cabecera.PVP4_Proporcion_6 = .Proportion6Price4
-            val_art.Cabecera.PVP5_Proporcion_6 = .Proportion6Price5
+            val_art.Article.PVP1_Proporcion_6 = .Proportion6Price1
+            val_art.Article.PVP2_Proporcion_6 = .Proportion6Price2
+            val_art.Article.PVP3_Proporcion_6 = .Proportion6Price3
+            val_art.Article.PVP4_Proporcion_6 = .Proportion6Price4
+            val_art.Article.PVP5_Proporcion_6 = .Proportion6Price5
 
-            val_art.Cabecera.PVP1_Proporcion_7 = .Proportion7Price1
-            val_art.Cabecera.PVP2_Proporcion_7 = .Proportion7Price2
-            val_art.Cabecera.PVP3_Proporcion_7 = .Proportion7Price3
-            val_art.Cabecera.PVP4_Proporcion_7 = .Proportion7Price4
-            val_art.Cabecera.PVP5_Proporcion_7 = .Proportion7Price5
+            val_art.Article.PVP1_Proporcion_7 = .Proportion7Price1
+            val_art.Article.PVP2_Proporcion_7 = .Proportion7Price2
+            val_art.Article.PVP3_Proporcion_7 = .Proportion7Price3
+            val_art.Article.PVP4_Proporcion_7 = .Proportion7Price4
+            val_art.Article.PVP5_Proporcion_7 = .Proportion7Price5
 
-            val_art.Cabecera.PVP1_Proporcion_8 = .Proportion8Price1
-            val_art.Cabecera.PVP2_Proporcion_8 = .Proportion8Price2
-            val_art.Cabecera.PVP3_Proporcion_8 = .Proportion8Price3
-            val_art.Cabecera.PVP4_Proporcion_8 = .Proportion8Price4
-            val_art.Cabecera.PVP5_Proporcion_8 = .Proportion8Price5
+            val_art.Article.PVP1_Proporcion_8 = .Proportion8Price1
+            val_art.Article.PVP2_Proporcion_8 = .Proportion8Price2
+            val_art.Article.PVP3_Proporcion_8 = .Proportion8Price3
+            val_art.Article.PVP4_Proporcion_8 = .Proportion8Price4
+            val_art.Article.PVP5_Proporcion_8 = .Proportion8Price5
 
-            val_art.Cabecera.PVP1_Proporcion_9 = .Proportion9Price1
-            val_art.Cabecera.PVP2_Proporcion_9 = .Proportion9Price2
-            val_art.Cabecera.PVP3_Proporcion_9 = .Proportion9Price3
-            val_art.Cabecera.PVP4_Proporcion_9 = .Proportion9Price4
-            val_art.Cabecera.PVP5_Proporcion_9 = .Proportion9Price5
+            val_art.Article.PVP1_Proporcion_9 = .Proportion9Price1
+            val_art.Article.PVP2_Proporcion_9 = .Proportion9Price2
+            val_art.Article.PVP3_Proporcion_9 = .Proportion9Price3
+            val_art.Article.PVP4_Proporcion_9 = .Proportion9Price4
+            val_art.Article.PVP5_Proporcion_9 = .Proportion9Price5
 
-            val_art.Cabecera.Precio_Rebajas_1 = .TyC_SalesPrice1
-            val_art.Cabecera.Precio_Rebajas_2 = .TyC_SalesPrice2
-            val_art.Cabecera.Precio_Rebajas_3 = .TyC_SalesPrice3
+            val_art.Article.Precio_Rebajas_1 = .TyC_SalesPrice1
+            val_art.Article.Precio_Rebajas_2 = .TyC_SalesPrice2
+            val_art.Article.Precio_Rebajas_3 = .TyC_SalesPrice3
 
-            val_art.Cabecera.Dto_Rebajas_1 = .TyC_DtoSalesPrice1
-            val_art.Cabecera.Dto_Rebajas_2 = .TyC_DtoSalesPrice2
-            val_art.Cabecera.Dto_Rebajas_3 = .TyC_DtoSalesPrice3
+            val_art.Article.Dto_Rebajas_1 = .TyC_DtoSalesPrice1
+            val_art.Article.Dto_Rebajas_2 = .TyC_DtoSalesPrice2
+            val_art.Article.Dto_Rebajas_3 = .TyC_DtoSalesPrice3
 
         End With
 
@@ -255,7 +255,7 @@ Partial Public Class ArticleSynchronizer
                     ' holding every profile error collected so far.
                     res.ListaErroresArticulo = lstErroresPer
                 ElseIf art_perf.Leer(num_perfil) = True Then
-                    art_perf.CopiarDatosArticulo(val_art.Cabecera)
+                    art_perf.CopiarDatosArticulo(val_art.Article)
 
                     If art_perf.Grabar(False, True, True, True) = False Then
                         lstErroresPer.Add(String.Format(Traducs.Traducs.Traduc(20613),
@@ -724,7 +724,7 @@ Partial Public Class ArticleSynchronizer
         End If
         ' The web data is copied onto the header that was just read, and the validation text read
         ' next reflects these mapped values.
-        mapeadorArticulos.MapExportToArticle(val_art.Cabecera, aux.ArticleData)
+        mapeadorArticulos.MapExportToArticle(val_art.Article, aux.ArticleData)
 
         msg_error = val_art.ListaErroresValidacion
         If msg_error.Length > 0 Then
@@ -754,7 +754,7 @@ Partial Public Class ArticleSynchronizer
                     lstErroresPer.Add(String.Format(Traducs.Traducs.Traduc(20610), CType(400320, ErrorMessages.ErrorCode), codi_perfil))
                     res.ListaErroresArticulo = lstErroresPer
                 ElseIf art_perf.Leer(codi_perfil) = True Then
-                    art_perf.CopiarDatosArticulo(val_art.Cabecera)
+                    art_perf.CopiarDatosArticulo(val_art.Article)
 
                     If art_perf.Grabar(False, True, True, True) = False Then
                         lstErroresPer.Add(String.Format(Traducs.Traducs.Traduc(20613),
@@ -1236,20 +1236,20 @@ Partial Public Class ArticleSynchronizer
             Exit Sub
         End If
 
-        mapeadorArticulos.MapExportToArticle(val_art.Cabecera, aux.ArticleData)
+        mapeadorArticulos.MapExportToArticle(val_art.Article, aux.ArticleData)
 
         ' fDepart is set here, because a department missing from the table has already returned
         ' with an error above.
         If AppState.GeneralParams.EnPlus_HeredarColorDepar Then
-            val_art.Cabecera.Color_Fondo = fDepart.Color_Fondo
-            val_art.Cabecera.Color_Letra = fDepart.Color_Letra
+            val_art.Article.Color_Fondo = fDepart.Color_Fondo
+            val_art.Article.Color_Letra = fDepart.Color_Letra
         End If
 
         ' When at least one profile will receive the article, it is forced active and sellable at
         ' the POS, overriding whatever MapExportToArticle set.
         If aux.ProfilesList.Count > 0 Then
-            val_art.Cabecera.Articulo_Inactivo = False
-            val_art.Cabecera.Es_Articulo_Vendible_TPV = True
+            val_art.Article.Articulo_Inactivo = False
+            val_art.Article.Es_Articulo_Vendible_TPV = True
         End If
 
         ' This runs after the mapping and the overrides above, so it works on the final header
@@ -1276,7 +1276,7 @@ Partial Public Class ArticleSynchronizer
                 ElseIf art_perf.Leer(codigo_perfil) = True Then
                     ' Passing True as the second argument differs from the two modify routines,
                     ' which pass only the header.
-                    art_perf.CopiarDatosArticulo(val_art.Cabecera, True)
+                    art_perf.CopiarDatosArticulo(val_art.Article, True)
 
                     If art_perf.Grabar(False, True, True, True) = False Then
                         lstErroresPer.Add(String.Format(Traducs.Traducs.Traduc(20613),

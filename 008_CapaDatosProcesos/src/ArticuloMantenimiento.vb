@@ -1,6 +1,116 @@
 Partial Public Class ArticuloMantenimiento
     Inherits CapaUtil.zMantenimiento
 
+    ''' <summary>
+    ''' Edit mode of the product held: Nuevo once ValoresInicialesCabecera has run or FijarModo(1)
+    ''' was called.
+    ''' </summary>
+    Public Enum ModoEdicion
+        Edicion = 0
+        Nuevo = 1
+    End Enum
+
+    ' Typed views of the header and of the current row of each line table. The table numbers are
+    ' those of the constructor flags: 1 recipe lines, 2 stock, 3 coefficients, 4 supplier agreed
+    ' prices, 5 alternative codes, 6 billing rates, 7 TyC definitions, 8 TyC combinations, 9 TyC
+    ' stock, 10 allergens, 11 supplement profiles.
+    Public Article As CapaDatos.DsArticulos.ArticulosRow
+    Public LineaEscandallo As CapaDatos.DsArticulos.Articulos_EscandallosRow
+    Public LineaStock As CapaDatos.DsArticulos.Articulos_StockRow
+    Public LineaCoeficiente As CapaDatos.DsArticulos.Articulos_CoeficientesRow
+    Public LineaProveedor As CapaDatos.DsArticulos.Articulos_PreciosPactadosRow
+    Public LineaAlternativo As CapaDatos.DsArticulos.Articulos_AlternativosRow
+    Public LineaTarifa As CapaDatos.DsArticulos.Articulos_TarifasFacturRow
+    Public LineaAlergia As CapaDatos.DsArticulos.Articulos_AlergiasRow
+    Public LineaPerfilSuplementos As CapaDatos.DsArticulos.Articulos_PerfilSuplementosRow
+
+    Public Tipo_Nuevo As ModoEdicion = ModoEdicion.Edicion
+
+    ' Working modes, taken from the configuration when the object is created. mComprobarBD turns
+    ' on the checks that query other tables.
+    Private mModoGestion As Boolean
+    Private mModoTPV As Boolean
+    Private mComprobarBD As Boolean = True
+
+    ' Traceability and serial-number flags as read from disk, so switching them can be checked
+    ' against the product's history.
+    Private mTeniaTrazabilidad As Boolean
+    Private mTeniaNumSerie As Boolean
+
+    Private mArticuloAuxiliar As ArticuloMantenimiento
+
+    ' Set by the mass re-save of products after a stock rebuild: the delete mode is kept off and
+    ' the bar code is to be worked out again.
+    Public ModoBorrado As Boolean
+    Public RecalcularCodigoBarras As Boolean
+
+    ''' <summary>
+    ''' Each flag links one line table, in the order of the table numbers above.
+    ''' </summary>
+    Public Sub New(ByVal pEscandallos As Boolean, ByVal pStock As Boolean, ByVal pCoeficientes As Boolean,
+                   ByVal pPreciosPactados As Boolean, ByVal pAlternativos As Boolean, ByVal pTarifas As Boolean,
+                   ByVal pDefinicionTyC As Boolean, ByVal pTyC As Boolean, ByVal pStockTyC As Boolean,
+                   ByVal pAlergias As Boolean, ByVal pPerfilSuplementos As Boolean)
+        MyBase.New(0)
+
+        EnlaceCabecera(New CapaDatos.DsArticulos.ArticulosDataTable)
+        If pEscandallos Then EnlaceLineas(1, New CapaDatos.DsArticulos.Articulos_EscandallosDataTable)
+        If pStock Then EnlaceLineas(2, New CapaDatos.DsArticulos.Articulos_StockDataTable)
+        If pCoeficientes Then EnlaceLineas(3, New CapaDatos.DsArticulos.Articulos_CoeficientesDataTable)
+        If pPreciosPactados Then EnlaceLineas(4, New CapaDatos.DsArticulos.Articulos_PreciosPactadosDataTable)
+        If pAlternativos Then EnlaceLineas(5, New CapaDatos.DsArticulos.Articulos_AlternativosDataTable)
+        If pTarifas Then EnlaceLineas(6, New CapaDatos.DsArticulos.Articulos_TarifasFacturDataTable)
+        If pDefinicionTyC Then EnlaceLineas(7, New CapaDatos.DsArticulos.Articulos_TyC_DefinicionDataTable)
+        If pTyC Then EnlaceLineas(8, New CapaDatos.DsArticulos.Articulos_TyCDataTable)
+        If pStockTyC Then EnlaceLineas(9, New CapaDatos.DsArticulos.Articulos_TyC_StockDataTable)
+        If pAlergias Then EnlaceLineas(10, New CapaDatos.DsArticulos.Articulos_AlergiasDataTable)
+        If pPerfilSuplementos Then EnlaceLineas(11, New CapaDatos.DsArticulos.Articulos_PerfilSuplementosDataTable)
+
+        mModoGestion = AppConfiguration.IsManagementEdition()
+        mModoTPV = AppConfiguration.IsTpvEnabled()
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Article = dr
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoLineas(ByVal nTabla As Integer, ByRef dr As DataRow)
+        Select Case nTabla
+            Case 1 : LineaEscandallo = dr
+            Case 2 : LineaStock = dr
+            Case 3 : LineaCoeficiente = dr
+            Case 4 : LineaProveedor = dr
+            Case 5 : LineaAlternativo = dr
+            Case 6 : LineaTarifa = dr
+            Case 10 : LineaAlergia = dr
+            Case 11 : LineaPerfilSuplementos = dr
+        End Select
+    End Sub
+
+    Protected Overrides Sub DespuesLeerDisco()
+        If Article IsNot Nothing Then
+            mTeniaTrazabilidad = Article.Articulo_Trazabilidad
+            mTeniaNumSerie = Article.Articulo_Con_Num_Serie
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Runs the four groups of header checks for the changed column.
+    ''' </summary>
+    Protected Overrides Sub ValidarCampoCabecera(ByRef dc As DataColumn, ByRef dr As DataRow, ByRef ValorPropuesto As Object, ByRef cadError As String)
+        ValidarCampoArticulo(dc, dr, ValorPropuesto, cadError)
+        ValidarOfertas(dc, dr, ValorPropuesto, cadError)
+        ValidarCamposComplementarios(dc, dr, ValorPropuesto, cadError)
+        ValidarCamposVenta(dc, dr, ValorPropuesto, cadError)
+    End Sub
+
+    ''' <summary>
+    ''' Sets the edit mode; 1 marks the product as new.
+    ''' </summary>
+    Public Sub FijarModo(ByVal pModo As ModoEdicion)
+        Tipo_Nuevo = pModo
+    End Sub
+
 #Region "VALORES INICIALES"
     ''' <summary>
     ''' Fills the defaults of a new product header. Unconditional defaults come first, then one
@@ -562,11 +672,11 @@ Partial Public Class ArticuloMantenimiento
                 If pError = "" AndAlso Not Article.Es_Inventariable Then
                     Dim fTextoError As String = ""
                     Dim fArticulos As String = ""
-                    ' Each recipe line in LineTables(1) is checked again now that the product is
+                    ' Each recipe line in Lin(1) is checked again now that the product is
                     ' no longer inventoriable. The article codes of failing lines are collected,
                     ' e.g. lines for articles 12 and 40 give "12,40" once the trailing comma is
                     ' removed.
-                    For Each fLinea As CapaDatos.DsArticulos.Articulos_EscandallosRow In LineTables(1).Select()
+                    For Each fLinea As CapaDatos.DsArticulos.Articulos_EscandallosRow In Lin(1).Select()
                         fTextoError = ValidarLineaEscandallo(fLinea)
                         If fTextoError <> "" Then
                             fArticulos = fArticulos & CStr(fLinea.Articulo) & ","
@@ -1229,7 +1339,7 @@ Partial Public Class ArticuloMantenimiento
             ' as O'K stays inside the SQL literal as 'O''K'.
             If Not AppConfiguration.IsReplenishmentMode() AndAlso PuedoValidar(LineaAlternativo, Traducs.Traducs.Traduc(5846), New String() {"Codigo_Alternativo", "Codigo_Proveedor"}) AndAlso CapaUtil.zRutinas.IsAlternativoValido_v31(LineaAlternativo.Codigo_Alternativo) Then
                 Dim fFiltro As String = "Codigo_Alternativo = '" & LineaAlternativo.Codigo_Alternativo.Replace("'", "''") & "' AND Codigo_Proveedor = " & LineaAlternativo.Codigo_Proveedor & " AND Linea <> '" & LineaAlternativo.Linea.ToString() & "'"
-                If LineTables(5).Select(fFiltro).GetUpperBound(0) >= 0 Then
+                If Lin(5).Select(fFiltro).GetUpperBound(0) >= 0 Then
                     ActivaError("")
                 Else
                     Dim fAlternativos As New CapaDatos.DsArticulos.Articulos_AlternativosDataTable
@@ -1703,5 +1813,423 @@ Partial Public Class ArticuloMantenimiento
         Return fEsta
 
     End Function
+
+#Region "CONSULTAS"
+
+    ' Recipe, offer and proportion checks below read other products straight from the database.
+    ' Every value goes in as a parameter.
+
+    Private Shared Function Parametros(ByVal ParamArray pValores() As Object) As List(Of SqlClient.SqlParameter)
+        Dim fParametros As New List(Of SqlClient.SqlParameter)
+        For fIndice As Integer = 0 To pValores.GetUpperBound(0)
+            fParametros.Add(New SqlClient.SqlParameter("@p" & fIndice.ToString(), pValores(fIndice)))
+        Next
+        Return fParametros
+    End Function
+
+    ''' <summary>
+    ''' Counts the rows of a COUNT(*) query whose values are @p0, @p1... in order.
+    ''' </summary>
+    Private Shared Function ContarRegistros(ByVal pConsulta As String, ByVal ParamArray pValores() As Object) As Integer
+        Dim ftba_consulta As New CapaUtil.zTableAdapter
+        Dim fResultado As Object = ftba_consulta.EjecutarEscalarConParametros(pConsulta, Parametros(pValores))
+        If fResultado Is Nothing OrElse IsDBNull(fResultado) Then Return 0
+        Return CInt(fResultado)
+    End Function
+
+    ''' <summary>
+    ''' Reads the given columns of one product, or Nothing when the code does not exist.
+    ''' </summary>
+    Private Shared Function LeerCamposArticulo(ByVal pCodigo As Decimal, ByVal pCampos As String) As CapaDatos.DsArticulos.ArticulosRow
+        Dim fArticulos As New CapaDatos.DsArticulos.ArticulosDataTable
+        Dim ftba_articulos As New CapaUtil.zTableAdapter
+        ftba_articulos.FillConParametros(fArticulos, pCampos, "Articulos", "Codigo = @p0", Parametros(pCodigo), "", True, True)
+        If fArticulos.Rows.Count = 0 Then Return Nothing
+        Return fArticulos(0)
+    End Function
+
+    Public Shared Function ArticleExists(ByVal pCodigo As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0", pCodigo) > 0
+    End Function
+
+    ''' <summary>
+    ''' Description of a PLU, empty when it does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerDescripcionPLU(ByVal pCodigo As Decimal) As String
+        Dim fArticulo As CapaDatos.DsArticulos.ArticulosRow = LeerCamposArticulo(pCodigo, "Codigo,Descripcion")
+        If fArticulo Is Nothing OrElse fArticulo.IsNull("Descripcion") Then Return ""
+        Return fArticulo.Descripcion
+    End Function
+
+    ''' <summary>
+    ''' Sales department of a PLU, 0 when it does not exist.
+    ''' </summary>
+    Public Shared Function ObtenerIdDepartamento(ByVal pCodigo As Decimal) As Decimal
+        Dim fArticulo As CapaDatos.DsArticulos.ArticulosRow = LeerCamposArticulo(pCodigo, "Codigo,Cod_Depto_Venta")
+        If fArticulo Is Nothing OrElse fArticulo.IsNull("Cod_Depto_Venta") Then Return 0
+        Return fArticulo.Cod_Depto_Venta
+    End Function
+
+    Public Shared Function GetCodigoIvaVenta(ByVal pCodigo As Decimal) As Decimal
+        Dim fArticulo As CapaDatos.DsArticulos.ArticulosRow = LeerCamposArticulo(pCodigo, "Codigo,Codigo_IVA_Venta")
+        If fArticulo Is Nothing OrElse fArticulo.IsNull("Codigo_IVA_Venta") Then Return 0
+        Return fArticulo.Codigo_IVA_Venta
+    End Function
+
+    ' Flags of one product; a product that does not exist answers False.
+    Private Shared Function MarcaArticulo(ByVal pCodigo As Decimal, ByVal pCampo As String) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0 AND " & pCampo & " = 1", pCodigo) > 0
+    End Function
+
+    Public Shared Function IsInactive(ByVal pCodigo As Decimal) As Boolean
+        Return MarcaArticulo(pCodigo, "Articulo_Inactivo")
+    End Function
+
+    Public Shared Function IsInventoried(ByVal pCodigo As Decimal) As Boolean
+        Return MarcaArticulo(pCodigo, "Es_Inventariable")
+    End Function
+
+    Public Shared Function IsBlockedForPurchases(ByVal pCodigo As Decimal) As Boolean
+        Return MarcaArticulo(pCodigo, "Bloqueo_Compras")
+    End Function
+
+    Public Shared Function IsSellableInManagement(ByVal pCodigo As Decimal) As Boolean
+        Return MarcaArticulo(pCodigo, "Es_Articulo_Vendible_Gestion")
+    End Function
+
+    ''' <summary>
+    ''' True for a size and colour (TyC) product.
+    ''' </summary>
+    Public Shared Function HasSizeAndColour(ByVal pCodigo As Decimal) As Boolean
+        Return MarcaArticulo(pCodigo, "Articulo_TyC")
+    End Function
+
+    ''' <summary>
+    ''' True for a product broken down into a recipe.
+    ''' </summary>
+    Public Shared Function IsBrokenDown(ByVal pCodigo As Decimal) As Boolean
+        Return MarcaArticulo(pCodigo, "Es_Escandallado")
+    End Function
+
+    Public Shared Function EsArticuloEscandallado(ByVal pCodigo As String) As Boolean
+        Return MarcaArticulo(CDec(pCodigo), "Es_Escandallado")
+    End Function
+
+    ''' <summary>
+    ''' Returns whether the product has lot traceability; pEsPack tells whether it is a pack.
+    ''' </summary>
+    Public Shared Function TieneTrazabilidad(ByVal pCodigo As Decimal, ByRef pEsPack As Boolean) As Boolean
+        Dim fArticulo As CapaDatos.DsArticulos.ArticulosRow = LeerCamposArticulo(pCodigo, "Codigo,Articulo_Trazabilidad,CodigoAsocPack")
+        pEsPack = False
+        If fArticulo Is Nothing Then Return False
+        pEsPack = Not fArticulo.IsNull("CodigoAsocPack") AndAlso fArticulo.CodigoAsocPack > 0
+        Return Not fArticulo.IsNull("Articulo_Trazabilidad") AndAlso fArticulo.Articulo_Trazabilidad
+    End Function
+
+    ''' <summary>
+    ''' Billing rate line of a product for one rate, or Nothing when it has none.
+    ''' </summary>
+    Public Shared Function ObtenerTarifaFacturacion(ByVal pCodigo As Decimal, ByVal pTarifa As Decimal) As CapaDatos.DsArticulos.Articulos_TarifasFacturRow
+        Dim fTarifas As New CapaDatos.DsArticulos.Articulos_TarifasFacturDataTable
+        Dim ftba_tarifas As New CapaUtil.zTableAdapter
+        ftba_tarifas.FillConParametros(fTarifas, "*", "Articulos_TarifasFactur", "Codigo = @p0 AND Codigo_Tarifa = @p1", Parametros(pCodigo, pTarifa), "Linea", True, True)
+        If fTarifas.Rows.Count = 0 Then Return Nothing
+        Return fTarifas(0)
+    End Function
+
+    ''' <summary>
+    ''' Adds to pTabla a stock row with every counter at 0 for a product and warehouse that have
+    ''' none yet. Linea follows the highest one the product has on disk.
+    ''' </summary>
+    Public Shared Function NuevaLineaStock(ByVal pTabla As CapaDatos.DsArticulos.Articulos_StockDataTable, ByVal pCodigo As Decimal, ByVal pAlmacen As Decimal) As CapaDatos.DsArticulos.Articulos_StockRow
+        Dim ftba_stock As New CapaUtil.zTableAdapter
+        Dim fMaximo As Object = ftba_stock.EjecutarEscalarConParametros("SELECT MAX(Linea) FROM Articulos_Stock WHERE Codigo = @p0", Parametros(pCodigo))
+        Dim fFila As CapaDatos.DsArticulos.Articulos_StockRow = pTabla.NewArticulos_StockRow()
+        For Each fColumna As DataColumn In pTabla.Columns
+            If fColumna.DataType Is GetType(Decimal) Then fFila(fColumna) = 0D
+        Next
+        fFila.Codigo = pCodigo
+        fFila.Linea = If(fMaximo Is Nothing OrElse IsDBNull(fMaximo), 0D, CDec(fMaximo)) + 1
+        fFila.Codigo_Almacen = pAlmacen
+        fFila.UltimaFechaUPC = CapaUtil.zSQL.FechaMinima
+        pTabla.AddArticulos_StockRow(fFila)
+        Return fFila
+    End Function
+
+    ''' <summary>
+    ''' True when the stock counters of the product show any purchase, sale, regularization,
+    ''' transfer or manufacturing in some warehouse.
+    ''' </summary>
+    Public Shared Function TieneMovimientos(ByVal pCodigo As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos_Stock WHERE Codigo = @p0 AND (Uds_Compras <> 0 OR Uds_Ventas <> 0 OR Uds_Regularizacion_In <> 0 OR Uds_Regularizacion_Out <> 0 OR Uds_Traspaso_In <> 0 OR Uds_Traspaso_Out <> 0 OR Uds_Fabricacion_In <> 0 OR Uds_Fabricacion_Out <> 0)", pCodigo) > 0
+    End Function
+
+    Public Shared Function TieneLotes(ByVal pCodigo As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Lotes_Lineas WHERE Articulo = @p0", pCodigo) > 0
+    End Function
+
+    Public Shared Function TieneNumerosSerie(ByVal pCodigo As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM NSerie_Lineas WHERE Articulo = @p0", pCodigo) > 0
+    End Function
+
+    ''' <summary>
+    ''' True when the PLU has any proportion 2 to 9 active.
+    ''' </summary>
+    Public Shared Function TieneProporciones(ByVal pCodigo As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0 AND (Es_Activar_Proporcion_2 = 1 OR Es_Activar_Proporcion_3 = 1 OR Es_Activar_Proporcion_4 = 1 OR Es_Activar_Proporcion_5 = 1 OR Es_Activar_Proporcion_6 = 1 OR Es_Activar_Proporcion_7 = 1 OR Es_Activar_Proporcion_8 = 1 OR Es_Activar_Proporcion_9 = 1)", pCodigo) > 0
+    End Function
+
+    Private Function TieneProporcionesActivas() As Boolean
+        Return Article.Es_Activar_Proporcion_2 OrElse Article.Es_Activar_Proporcion_3 OrElse Article.Es_Activar_Proporcion_4 OrElse Article.Es_Activar_Proporcion_5 OrElse
+               Article.Es_Activar_Proporcion_6 OrElse Article.Es_Activar_Proporcion_7 OrElse Article.Es_Activar_Proporcion_8 OrElse Article.Es_Activar_Proporcion_9
+    End Function
+
+    ''' <summary>
+    ''' A gift is circular when the gift product has a type 2 offer that gives this product back.
+    ''' </summary>
+    Public Shared Function EsRegaloCircular(ByVal pRegalo As Decimal, ByVal pCodigo As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0 AND Tipo_Oferta_Activa = 2 AND Oferta2_Plu_Regalo = @p1", pRegalo, pCodigo) > 0
+    End Function
+
+    ''' <summary>
+    ''' A gift PLU must exist and be sellable at the TPV.
+    ''' </summary>
+    Public Shared Function RegaloNoVendible(ByVal pRegalo As Decimal) As Boolean
+        Return Not MarcaArticulo(pRegalo, "Es_Articulo_Vendible_TPV")
+    End Function
+
+    ' Each count is 1 when the PLU is itself associated with that kind of product, 0 otherwise.
+    Public Shared Function RegaloEnMenus(ByVal pCodigo As Decimal) As Integer
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0 AND CodigoAsocMenu > 0", pCodigo)
+    End Function
+
+    Public Shared Function RegaloEnFastFood(ByVal pCodigo As Decimal) As Integer
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0 AND CodigoAsocFastFood > 0", pCodigo)
+    End Function
+
+    Public Shared Function RegaloEnPacks(ByVal pCodigo As Decimal) As Integer
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0 AND CodigoAsocPack > 0", pCodigo)
+    End Function
+
+    Public Shared Function RegaloEnBonos(ByVal pCodigo As Decimal) As Integer
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0 AND CodigoAsocBono > 0", pCodigo)
+    End Function
+
+    Public Shared Function RegaloEnTratamientos(ByVal pCodigo As Decimal) As Integer
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Codigo = @p0 AND CodigoAsocTratamiento > 0", pCodigo)
+    End Function
+
+    ''' <summary>
+    ''' A gift department must exist.
+    ''' </summary>
+    Public Shared Function DepartamentoRegaloNoValido(ByVal pDepartamento As Decimal) As Boolean
+        Return pDepartamento > 0 AndAlso ContarRegistros("SELECT COUNT(*) FROM Departamentos WHERE Codigo = @p0", pDepartamento) = 0
+    End Function
+
+    ' A gift department may not hold products associated with menus, fast food, packs, bonos or
+    ' treatments, nor combined products.
+    Public Shared Function DepartamentoRegaloConMenus(ByVal pDepartamento As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Cod_Depto_Venta = @p0 AND CodigoAsocMenu > 0", pDepartamento) > 0
+    End Function
+
+    Public Shared Function DepartamentoRegaloConFastFood(ByVal pDepartamento As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Cod_Depto_Venta = @p0 AND CodigoAsocFastFood > 0", pDepartamento) > 0
+    End Function
+
+    Public Shared Function DepartamentoRegaloConPacks(ByVal pDepartamento As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Cod_Depto_Venta = @p0 AND CodigoAsocPack > 0", pDepartamento) > 0
+    End Function
+
+    Public Shared Function DepartamentoRegaloConBonos(ByVal pDepartamento As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Cod_Depto_Venta = @p0 AND CodigoAsocBono > 0", pDepartamento) > 0
+    End Function
+
+    Public Shared Function DepartamentoRegaloConTratamientos(ByVal pDepartamento As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Cod_Depto_Venta = @p0 AND CodigoAsocTratamiento > 0", pDepartamento) > 0
+    End Function
+
+    Public Shared Function DepartamentoRegaloConCombinados(ByVal pDepartamento As Decimal) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos WHERE Cod_Depto_Venta = @p0 AND Es_Combinable = 1", pDepartamento) > 0
+    End Function
+
+#End Region
+
+#Region "ESCANDALLOS"
+
+    ''' <summary>
+    ''' True when the product held is a recipe.
+    ''' </summary>
+    Public Function TieneEscandallo() As Boolean
+        Return Article.Es_Escandallado
+    End Function
+
+    ''' <summary>
+    ''' A self-recipe (type 2) holds a fixed part of itself: its first line gives the fixed
+    ''' quantity, which is shared out over Uds_Escandalladas.
+    ''' </summary>
+    Public Function TieneParteFija() As Boolean
+        Return Article.Es_Escandallado AndAlso Article.Es_Autoescandallado
+    End Function
+
+    ''' <summary>
+    ''' A type 4 recipe keeps a variable part of its own, so it is not broken down into its lines.
+    ''' </summary>
+    Public Function TieneParteVariable() As Boolean
+        Return Article.Es_Escandallado AndAlso Article.Tipo_Escandallo = 4
+    End Function
+
+    Private Function HayLineasEscandallo() As Boolean
+        Return Lin(1) IsNot Nothing AndAlso Lin(1).Select().Length > 0
+    End Function
+
+    ''' <summary>
+    ''' True when the product is a component of some other product's recipe.
+    ''' </summary>
+    Public Shared Function EstaEnEscandallos(ByVal pCodigo As String) As Boolean
+        Return ContarRegistros("SELECT COUNT(*) FROM Articulos_Escandallos WHERE Articulo = @p0 AND Codigo <> @p0", CDec(pCodigo)) > 0
+    End Function
+
+    ''' <summary>
+    ''' Recipe totals per unit made: the sum of units by cost of the lines over Uds_Escandalladas.
+    ''' Each line's totals are brought up to date on the way.
+    ''' </summary>
+    Public Sub RecalcularEscandallo()
+        If Lin(1) Is Nothing Then Exit Sub
+        Dim fTotalPMC As Decimal = 0
+        Dim fTotalUPC As Decimal = 0
+        For Each fLinea As CapaDatos.DsArticulos.Articulos_EscandallosRow In Lin(1).Select()
+            fLinea.Total_A_PMC = CapaUtil.zDecimales.FPrecioAlmacen(fLinea.Unidades * fLinea.PMC)
+            fLinea.Total_A_UPC = CapaUtil.zDecimales.FPrecioAlmacen(fLinea.Unidades * fLinea.UPC)
+            fTotalPMC += fLinea.Total_A_PMC
+            fTotalUPC += fLinea.Total_A_UPC
+        Next
+        If Article.Es_Escandallado AndAlso Article.Uds_Escandalladas > 0 Then
+            Article.Total_Escandallo_A_PMC = CapaUtil.zDecimales.FPrecioAlmacen(fTotalPMC / Article.Uds_Escandalladas)
+            Article.Total_Escandallo_A_UPC = CapaUtil.zDecimales.FPrecioAlmacen(fTotalUPC / Article.Uds_Escandalladas)
+        Else
+            Article.Total_Escandallo_A_PMC = 0
+            Article.Total_Escandallo_A_UPC = 0
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A product that is not inventoriable takes its stock from its components, so each
+    ''' component must then be inventoriable or a recipe itself. Returns the error text, or "".
+    ''' </summary>
+    Private Function ValidarLineaEscandallo(ByVal pLinea As CapaDatos.DsArticulos.Articulos_EscandallosRow) As String
+        If Article.Es_Inventariable OrElse pLinea.IsNull("Articulo") OrElse pLinea.Articulo = Article.Codigo Then Return ""
+        If IsInventoried(pLinea.Articulo) OrElse IsBrokenDown(pLinea.Articulo) Then Return ""
+        Return String.Format("EL ARTÍCULO {0} DEL ESCANDALLO NO ES INVENTARIABLE NI ESCANDALLADO", pLinea.Articulo)
+    End Function
+
+    ''' <summary>
+    ''' A component may not contain this product anywhere down its own recipe.
+    ''' </summary>
+    Private Function ValidarEscandalloRecursivo(ByVal pLinea As CapaDatos.DsArticulos.Articulos_EscandallosRow) As String
+        If pLinea.IsNull("Articulo") OrElse pLinea.Articulo = Article.Codigo Then Return ""
+        Dim fVistos As New List(Of Decimal)
+        Dim fPendientes As New Queue(Of Decimal)
+        fPendientes.Enqueue(pLinea.Articulo)
+        Dim ftba_escandallos As New CapaUtil.zTableAdapter
+        Do While fPendientes.Count > 0
+            Dim fCodigo As Decimal = fPendientes.Dequeue()
+            If fVistos.Contains(fCodigo) Then Continue Do
+            fVistos.Add(fCodigo)
+            Dim fLineas As New CapaDatos.DsArticulos.Articulos_EscandallosDataTable
+            ftba_escandallos.FillConParametros(fLineas, "Codigo,Linea,Articulo", "Articulos_Escandallos", "Codigo = @p0", Parametros(fCodigo), "", True, True)
+            For Each fLinea As CapaDatos.DsArticulos.Articulos_EscandallosRow In fLineas.Select()
+                If fLinea.IsNull("Articulo") OrElse fLinea.Articulo = fCodigo Then Continue For
+                If fLinea.Articulo = Article.Codigo Then
+                    Return String.Format("EL ESCANDALLO DEL ARTÍCULO {0} CONTIENE ESTE ARTÍCULO", pLinea.Articulo)
+                End If
+                fPendientes.Enqueue(fLinea.Articulo)
+            Next
+        Loop
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Sets the units a recipe makes and the unit proportion shown on labels.
+    ''' </summary>
+    Public Sub Establecer_UdsEscandalladas_UdsEtiquetas(ByVal pUnidades As Decimal)
+        Article.Uds_Escandalladas = pUnidades
+        Article.Proporcion_Ud_Superior = pUnidades
+    End Sub
+
+#End Region
+
+    ''' <summary>
+    ''' The pre-order coefficient multiplies ordered quantities, so a value of 0 or less goes back
+    ''' to 1.
+    ''' </summary>
+    Private Sub ActualizarCoeficientePrePedidos()
+        If Article.IsNull("Coeficiente_PrePedidos") OrElse Article.Coeficiente_PrePedidos <= 0 Then
+            Article.Coeficiente_PrePedidos = 1
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Brings the price increment of level pNivel (1 to 5) into line with that sale price and
+    ''' the last purchase cost.
+    ''' </summary>
+    Public Sub Act_Calculo_Márgenes(ByVal pNivel As Integer)
+        If Article.UPC = 0 Then Exit Sub
+        Dim fPrecio As Decimal = CDec(Article("PVP" & pNivel.ToString()))
+        Article("Por_Increm_Precio_" & pNivel.ToString()) = Math.Round((fPrecio / Article.UPC - 1) * 100, 2)
+    End Sub
+
+    ''' <summary>
+    ''' Another product holding the same alternative code, as a list of product codes; "" when
+    ''' there is none. pLineas, when given, is searched as well, leaving out pLinea.
+    ''' </summary>
+    Private Function BuscarAlternativoDuplicado(ByVal pLinea As CapaDatos.DsArticulos.Articulos_AlternativosRow, ByVal pLineas As DataTable) As String
+        Dim fCodigos As New List(Of String)
+        If pLineas IsNot Nothing Then
+            For Each fFila As CapaDatos.DsArticulos.Articulos_AlternativosRow In pLineas.Select()
+                If fFila IsNot pLinea AndAlso fFila.Codigo_Alternativo = pLinea.Codigo_Alternativo AndAlso Not fCodigos.Contains(fFila.Codigo.ToString()) Then fCodigos.Add(fFila.Codigo.ToString())
+            Next
+        End If
+        Dim fAlternativos As New CapaDatos.DsArticulos.Articulos_AlternativosDataTable
+        Dim ftba_alternativos As New CapaUtil.zTableAdapter
+        ftba_alternativos.FillConParametros(fAlternativos, "Codigo,Linea", "Articulos_Alternativos", "Codigo_Alternativo = @p0 AND Codigo <> @p1", Parametros(pLinea.Codigo_Alternativo, pLinea.Codigo), "", True, True)
+        For Each fFila As CapaDatos.DsArticulos.Articulos_AlternativosRow In fAlternativos.Select()
+            If Not fCodigos.Contains(fFila.Codigo.ToString()) Then fCodigos.Add(fFila.Codigo.ToString())
+        Next
+        Return String.Join(",", fCodigos)
+    End Function
+
+    ''' <summary>
+    ''' A manually typed product code must be numeric, 1 to 13 digits, and may not be an
+    ''' alternative code of another product when pComprobarAlternativos is set. Returns the error
+    ''' text, or "".
+    ''' </summary>
+    Public Function ValidarCodigoManual(ByVal pTexto As String, ByVal pCodigo As Decimal, ByVal pComprobarAlternativos As Boolean) As String
+        If Not CapaUtil.zRutinas.IsNumericoPuro(pTexto.Trim()) OrElse pTexto.Trim().Length > 13 OrElse pCodigo < 1 Then
+            Return Traducs.Traducs.Traduc(8252)
+        End If
+        If pComprobarAlternativos AndAlso ContarRegistros("SELECT COUNT(*) FROM Articulos_Alternativos WHERE Codigo_Alternativo = @p0 AND Codigo <> @p1", pTexto.Trim(), pCodigo) > 0 Then
+            Return Traducs.Traducs.Traduc(5843)
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Size and colour (TyC) lines: a definition value needs a description, unique within its
+    ''' dimension, since the values are looked up by description.
+    ''' </summary>
+    Private Sub ValidarCampoLineasPaquete(ByVal pTabla As Integer, ByRef pColumna As DataColumn, ByRef pFila As DataRow, ByRef pValor As Object, ByRef pError As String)
+        If pTabla <> 7 OrElse pColumna.ColumnName <> "Descripcion" Then Exit Sub
+        Dim fDefinicion As CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow = CType(pFila, CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow)
+        If fDefinicion.IsNull("Descripcion") OrElse fDefinicion.Descripcion.Trim() = "" Then
+            pError = "DEBE INDICAR UNA DESCRIPCIÓN"
+            Exit Sub
+        End If
+        For Each fOtra As CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow In Lin(7).Select("NumD = " & fDefinicion.NumD.ToString())
+            If fOtra IsNot fDefinicion AndAlso Not fOtra.IsNull("Descripcion") AndAlso fOtra.Descripcion = fDefinicion.Descripcion Then
+                pError = "LA DESCRIPCIÓN YA EXISTE"
+                Exit Sub
+            End If
+        Next
+    End Sub
 
 End Class

@@ -137,12 +137,12 @@ Partial Public Class SalesReports3
                         ' If the article cannot be read, or the driver's Tipo_Comision is outside
                         ' 1 to 5, the rate stays 0 and no row is written.
                         If articulo.Leer(plus(j)) = True Then
-                            esComisionable = articulo.yby.Es_Comisionable
-                            If repartidor.Tipo_Comision = 1 Then porcentaje = articulo.yby.Por_Comision1
-                            If repartidor.Tipo_Comision = 2 Then porcentaje = articulo.yby.Por_Comision2
-                            If repartidor.Tipo_Comision = 3 Then porcentaje = articulo.yby.Por_Comision3
-                            If repartidor.Tipo_Comision = 4 Then porcentaje = articulo.yby.Por_Comision4
-                            If repartidor.Tipo_Comision = 5 Then porcentaje = articulo.yby.Por_Comision5
+                            esComisionable = articulo.Article.Es_Comisionable
+                            If repartidor.Tipo_Comision = 1 Then porcentaje = articulo.Article.Por_Comision1
+                            If repartidor.Tipo_Comision = 2 Then porcentaje = articulo.Article.Por_Comision2
+                            If repartidor.Tipo_Comision = 3 Then porcentaje = articulo.Article.Por_Comision3
+                            If repartidor.Tipo_Comision = 4 Then porcentaje = articulo.Article.Por_Comision4
+                            If repartidor.Tipo_Comision = 5 Then porcentaje = articulo.Article.Por_Comision5
                         End If
                         ' Products with a zero or negative rate are left out even when marked
                         ' commissionable.
@@ -248,12 +248,12 @@ Partial Public Class SalesReports3
                         Dim porcentaje As Decimal = 0
                         Dim esComisionable As Boolean = False
                         If articulo.Leer(plus(j)) = True Then
-                            esComisionable = articulo.yby.Es_Comisionable
-                            If repartidor.Tipo_Comision = 1 Then porcentaje = articulo.yby.Por_Comision1
-                            If repartidor.Tipo_Comision = 2 Then porcentaje = articulo.yby.Por_Comision2
-                            If repartidor.Tipo_Comision = 3 Then porcentaje = articulo.yby.Por_Comision3
-                            If repartidor.Tipo_Comision = 4 Then porcentaje = articulo.yby.Por_Comision4
-                            If repartidor.Tipo_Comision = 5 Then porcentaje = articulo.yby.Por_Comision5
+                            esComisionable = articulo.Article.Es_Comisionable
+                            If repartidor.Tipo_Comision = 1 Then porcentaje = articulo.Article.Por_Comision1
+                            If repartidor.Tipo_Comision = 2 Then porcentaje = articulo.Article.Por_Comision2
+                            If repartidor.Tipo_Comision = 3 Then porcentaje = articulo.Article.Por_Comision3
+                            If repartidor.Tipo_Comision = 4 Then porcentaje = articulo.Article.Por_Comision4
+                            If repartidor.Tipo_Comision = 5 Then porcentaje = articulo.Article.Por_Comision5
                         End If
                         If esComisionable = True And porcentaje > 0 Then
                             comision = (total * porcentaje) / 100

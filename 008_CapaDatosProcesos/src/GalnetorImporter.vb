@@ -328,39 +328,39 @@ Partial Public Class GalnetorImporter
                     If SobreArticulos Then
 
                         ' Today's date with the time set to midnight.
-                        c.oArticulos.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                        c.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
 
                         ' In a single-line If, every statement after Then depends on the
                         ' condition, so both flags here are set only when the price differs from
                         ' PVP1. Each tier is compared before the assignments below overwrite PVP1
                         ' to PVP5; moving these checks after them would leave every flag unset.
-                        If Precio <> c.oArticulos.PVP1 Then c.oArticulos.ArticuloModificado = True : c.oArticulos.Es_Modificado_Etiquetas = True
-                        If Precio <> c.oArticulos.PVP1 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                        If Precio <> c.oArticulos.PVP2 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                        If Precio <> c.oArticulos.PVP3 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                        If Precio <> c.oArticulos.PVP4 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                        If Precio <> c.oArticulos.PVP5 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                        If Precio <> c.Article.PVP1 Then c.Article.ArticuloModificado = True : c.Article.Es_Modificado_Etiquetas = True
+                        If Precio <> c.Article.PVP1 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                        If Precio <> c.Article.PVP2 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                        If Precio <> c.Article.PVP3 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                        If Precio <> c.Article.PVP4 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                        If Precio <> c.Article.PVP5 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
                         ' On update, the family, subfamily and department are always replaced by
                         ' the configured defaults, whatever the article had before.
-                        c.oArticulos.CodFamilia = ArtFamilia
-                        c.oArticulos.CodSubfamilia = ArtSubfamilia
-                        c.oArticulos.Cod_Depto_Venta = ArtDepartamento
-                        c.oArticulos.Descripcion = Descripcion
-                        c.oArticulos.Cod_IVA_Compra = Codigo_IVA_Venta
-                        c.oArticulos.Codigo_IVA_Venta = Codigo_IVA_Venta
-                        c.oArticulos.UPC = Coste
-                        c.oArticulos.PVP1 = Precio
-                        c.oArticulos.PVP2 = Precio
-                        c.oArticulos.PVP3 = Precio
-                        c.oArticulos.PVP4 = Precio
-                        c.oArticulos.PVP5 = Precio
-                        c.oArticulos.Es_Inventariable = True
-                        c.oArticulos.Es_Vendible = True
-                        c.oArticulos.Es_Articulo_Vendible_TPV = True
-                        c.oArticulos.Emitir_Etiqueta = True
-                        c.oArticulos.Descripcion_Ticket = Descripcion
-                        c.oArticulos.Descripcion_Display = Descripcion
+                        c.Article.CodFamilia = ArtFamilia
+                        c.Article.CodSubfamilia = ArtSubfamilia
+                        c.Article.Cod_Depto_Venta = ArtDepartamento
+                        c.Article.Descripcion = Descripcion
+                        c.Article.Cod_IVA_Compra = Codigo_IVA_Venta
+                        c.Article.Codigo_IVA_Venta = Codigo_IVA_Venta
+                        c.Article.UPC = Coste
+                        c.Article.PVP1 = Precio
+                        c.Article.PVP2 = Precio
+                        c.Article.PVP3 = Precio
+                        c.Article.PVP4 = Precio
+                        c.Article.PVP5 = Precio
+                        c.Article.Es_Inventariable = True
+                        c.Article.Es_Vendible = True
+                        c.Article.Es_Articulo_Vendible_TPV = True
+                        c.Article.Emitir_Etiqueta = True
+                        c.Article.Descripcion_Ticket = Descripcion
+                        c.Article.Descripcion_Display = Descripcion
                         c.RellenaNulosCabecera()
 
                         ' Cost is also written to the first row of Lin(3), so that table must
@@ -392,34 +392,34 @@ Partial Public Class GalnetorImporter
 
                     'El artículo no existe. Lo creamos
                     c.Nuevo(Codigo)
-                    c.oArticulos.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                    c.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
 
                     ' A new article gets every label flag set, with no price comparison.
-                    c.oArticulos.ArticuloModificado = True : c.oArticulos.Es_Modificado_Etiquetas = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                    c.Article.ArticuloModificado = True : c.Article.Es_Modificado_Etiquetas = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
-                    c.oArticulos.CodFamilia = ArtFamilia
-                    c.oArticulos.CodSubfamilia = ArtSubfamilia
-                    c.oArticulos.Cod_Depto_Venta = ArtDepartamento
-                    c.oArticulos.Descripcion = Descripcion
-                    c.oArticulos.Cod_IVA_Compra = Codigo_IVA_Venta
-                    c.oArticulos.Codigo_IVA_Venta = Codigo_IVA_Venta
-                    c.oArticulos.UPC = Coste
-                    c.oArticulos.PVP1 = Precio
-                    c.oArticulos.PVP2 = Precio
-                    c.oArticulos.PVP3 = Precio
-                    c.oArticulos.PVP4 = Precio
-                    c.oArticulos.PVP5 = Precio
-                    c.oArticulos.Es_Inventariable = True
-                    c.oArticulos.Es_Vendible = True
-                    c.oArticulos.Es_Articulo_Vendible_TPV = True
-                    c.oArticulos.Emitir_Etiqueta = True
-                    c.oArticulos.Descripcion_Ticket = Descripcion
-                    c.oArticulos.Descripcion_Display = Descripcion
+                    c.Article.CodFamilia = ArtFamilia
+                    c.Article.CodSubfamilia = ArtSubfamilia
+                    c.Article.Cod_Depto_Venta = ArtDepartamento
+                    c.Article.Descripcion = Descripcion
+                    c.Article.Cod_IVA_Compra = Codigo_IVA_Venta
+                    c.Article.Codigo_IVA_Venta = Codigo_IVA_Venta
+                    c.Article.UPC = Coste
+                    c.Article.PVP1 = Precio
+                    c.Article.PVP2 = Precio
+                    c.Article.PVP3 = Precio
+                    c.Article.PVP4 = Precio
+                    c.Article.PVP5 = Precio
+                    c.Article.Es_Inventariable = True
+                    c.Article.Es_Vendible = True
+                    c.Article.Es_Articulo_Vendible_TPV = True
+                    c.Article.Emitir_Etiqueta = True
+                    c.Article.Descripcion_Ticket = Descripcion
+                    c.Article.Descripcion_Display = Descripcion
 
                     c.RellenaNulosCabecera()
                     Dim Validacion As String
@@ -844,11 +844,11 @@ Partial Public Class GalnetorImporter
                 If c.Leer(CodigoArticulo) Then
 
                     'Si el artículo existe actualizamos la oferta
-                    c.oArticulos.Fecha_Inicial_Oferta = desde
-                    c.oArticulos.Fecha_Final_Oferta = hasta
-                    c.oArticulos.Tipo_Oferta_Activa = 1
-                    c.oArticulos.Oferta1_Precio = precio
-                    c.oArticulos.Oferta1_Dto = 0
+                    c.Article.Fecha_Inicial_Oferta = desde
+                    c.Article.Fecha_Final_Oferta = hasta
+                    c.Article.Tipo_Oferta_Activa = 1
+                    c.Article.Oferta1_Precio = precio
+                    c.Article.Oferta1_Dto = 0
 
                     If c.Grabar(False, True, True, True) = False Then
                         If Rapport Then
@@ -1166,14 +1166,14 @@ Partial Public Class GalnetorImporter
                         End If
 
                         'EL ARTÍCULO ES INVENTARIABLE
-                        If Not oArticulos.oArticulos.Es_Inventariable Then
+                        If Not oArticulos.Article.Es_Inventariable Then
                             If Rapport Then
                                 Detalle &= String.Format("EL ARTÍCULO ESPECIFICADO: {0} NO ES INVENTARIABLE.", CodigoArticulo) & Chr(13) + Chr(10)
                             End If
                             Continue For
                         End If
 
-                        NomArticulo = oArticulos.oArticulos.Descripcion
+                        NomArticulo = oArticulos.Article.Descripcion
 
                         'CANTIDAD CAJAS
                         If Not CapaUtil.zRutinas.IsNumericoPuro(ValorCampo(5)) Then

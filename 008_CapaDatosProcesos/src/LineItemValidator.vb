@@ -43,15 +43,15 @@ Partial Public Class LineItemValidator
                 If Not oArt.Leer(CType(row, DsMovimientos.LineasFacturasRow).Cod_Articulo) Then
                     sErr = Traduc(4360)
                 Else
-                    CType(row, DsMovimientos.LineasFacturasRow).PMC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).PMC
-                    CType(row, DsMovimientos.LineasFacturasRow).UPC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).UPC
+                    CType(row, DsMovimientos.LineasFacturasRow).PMC = CType(oArt.Article, CapaDatos.DsArticulos.ArticulosRow).PMC
+                    CType(row, DsMovimientos.LineasFacturasRow).UPC = CType(oArt.Article, CapaDatos.DsArticulos.ArticulosRow).UPC
 
                     ' Taken together, these three rules reject an article only when it is neither
                     ' inventoriable nor composite.
                     bInventariableOK = False
-                    If Not CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Escandallado And CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Inventariable Then bInventariableOK = True
-                    If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Inventariable And oArt.TieneParteVariable Then bInventariableOK = True
-                    If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Escandallado Then bInventariableOK = True
+                    If Not CType(oArt.Article, DsArticulos.ArticulosRow).Es_Escandallado And CType(oArt.Article, DsArticulos.ArticulosRow).Es_Inventariable Then bInventariableOK = True
+                    If CType(oArt.Article, DsArticulos.ArticulosRow).Es_Inventariable And oArt.TieneParteVariable Then bInventariableOK = True
+                    If CType(oArt.Article, DsArticulos.ArticulosRow).Es_Escandallado Then bInventariableOK = True
 
                     If bInventariableOK = False Then
                         sErr = Traduc(8729)
@@ -59,17 +59,17 @@ Partial Public Class LineItemValidator
 
                     ' Only a composite article with no variable part that is not inventoriable is
                     ' marked for breakdown.
-                    If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Escandallado And Not oArt.TieneParteVariable And Not CType(oArt.Cabecera, DsArticulos.ArticulosRow).Es_Inventariable Then bArtEscandallado = True
+                    If CType(oArt.Article, DsArticulos.ArticulosRow).Es_Escandallado And Not oArt.TieneParteVariable And Not CType(oArt.Article, DsArticulos.ArticulosRow).Es_Inventariable Then bArtEscandallado = True
                     ' This is assigned after the inventoriable check, so for an inactive article
                     ' this message replaces that one.
-                    If CType(oArt.Cabecera, DsArticulos.ArticulosRow).Articulo_Inactivo Then sErr = Traduc(14890) 'Artículo inactivo
+                    If CType(oArt.Article, DsArticulos.ArticulosRow).Articulo_Inactivo Then sErr = Traduc(14890) 'Artículo inactivo
 
                     CType(row, DsMovimientos.LineasFacturasRow).Desglose = bArtEscandallado
-                    CType(row, DsMovimientos.LineasFacturasRow).Articulo_TyC = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_TyC
-                    CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie = CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_Con_Num_Serie
+                    CType(row, DsMovimientos.LineasFacturasRow).Articulo_TyC = CType(oArt.Article, CapaDatos.DsArticulos.ArticulosRow).Articulo_TyC
+                    CType(row, DsMovimientos.LineasFacturasRow).Articulo_NSerie = CType(oArt.Article, CapaDatos.DsArticulos.ArticulosRow).Articulo_Con_Num_Serie
                     ' Both branches clear Lote and Uds_Lote_Trazabilidad, so changing the article
                     ' always drops any batch already entered.
-                    If CType(oArt.Cabecera, CapaDatos.DsArticulos.ArticulosRow).Articulo_Trazabilidad Then
+                    If CType(oArt.Article, CapaDatos.DsArticulos.ArticulosRow).Articulo_Trazabilidad Then
                         CType(row, DsMovimientos.LineasFacturasRow).Articulo_Trazabilidad = True
                         CType(row, DsMovimientos.LineasFacturasRow).Lote = ""
                         CType(row, DsMovimientos.LineasFacturasRow).Uds_Lote_Trazabilidad = 0
@@ -206,20 +206,20 @@ Partial Public Class LineItemValidator
         Else
             ' An inventoriable article is not broken down. It returns a single row numbered 1
             ' whose units equal Coeficiente.
-            If oArtContable.Cabecera.Es_Inventariable Then
-                If oArtContable.Cabecera.Articulo_Trazabilidad Then
+            If oArtContable.Article.Es_Inventariable Then
+                If oArtContable.Article.Articulo_Trazabilidad Then
                     ' Here codes are added without a duplicate check, unlike the component codes
                     ' below.
                     ltlote.Add(CodArtContable)
                 End If
-                If oArtContable.Cabecera.Articulo_Con_Num_Serie Then
+                If oArtContable.Article.Articulo_Con_Num_Serie Then
                     ltNumserie.Add(CodArtContable)
                 End If
                 nuevaFila = DtDesglose.NewDTDesgloseRow
                 nuevaFila.Numero = 1
                 nuevaFila.CodArticulo = CodArtContable
-                nuevaFila.Precio = oArtContable.Cabecera.PMC
-                nuevaFila.Total = oArtContable.Cabecera.UPC
+                nuevaFila.Precio = oArtContable.Article.PMC
+                nuevaFila.Total = oArtContable.Article.UPC
                 nuevaFila.UdsTotales = Coeficiente
                 DtDesglose.AddDTDesgloseRow(nuevaFila)
 
@@ -238,14 +238,14 @@ Partial Public Class LineItemValidator
                         If oArtitmen.TieneEscandallo AndAlso oArtitmen.Lin(1).Rows.Count = 0 Then
                             EsLineaPadre2 = False
                         End If
-                        If oArtitmen.TieneEscandallo = False AndAlso oArtitmen.Cabecera.Es_Inventariable = False Then 'articulos no pueden ser a la vez almacenable y escandallado
+                        If oArtitmen.TieneEscandallo = False AndAlso oArtitmen.Article.Es_Inventariable = False Then 'articulos no pueden ser a la vez almacenable y escandallado
                             EsLineaPadre2 = False
                         End If
                         'Si artitmen es un escandallado, desglosamos el escandallo en lineas, si tiene trazabilidad
                         'añadimos cada tipo de artitmen al conjunto necesario para comprobar la trazabilidad
                         If EsLineaPadre2 Then
                             'Si artitmen es un escandallado, desglosamos el escandallo en lineas
-                            If oArtitmen.TieneEscandallo And oArtitmen.TieneParteVariable = False And oArtitmen.Cabecera.Es_Inventariable = False Then 'Si es un artículo escandallado
+                            If oArtitmen.TieneEscandallo And oArtitmen.TieneParteVariable = False And oArtitmen.Article.Es_Inventariable = False Then 'Si es un artículo escandallado
                                 For Each linEscandallo2 In oArtitmen.Lin(1).Select
                                     If oArtItems.Leer(linEscandallo2.Articulo) Then
                                         EsLineaItems2 = True
@@ -262,18 +262,18 @@ Partial Public Class LineItemValidator
                                             nuevaFila.CodArticulo = linEscandallo2.Articulo
                                             UdsArea_L1 = Coeficiente
                                             UdsArtItems_L1 = linEscandallo.Unidades
-                                            UdsArea_L2 = oArtContable.Cabecera.Uds_Escandalladas
-                                            UdsArtItems_L2 = oArtitmen.Cabecera.Uds_Escandalladas
+                                            UdsArea_L2 = oArtContable.Article.Uds_Escandalladas
+                                            UdsArtItems_L2 = oArtitmen.Article.Uds_Escandalladas
                                             ' From here PMC_L1 and UPC_L1 hold unit counts, not
                                             ' prices.
                                             PMC_L1 = linEscandallo2.Unidades
-                                            PMC_L2 = oArtItems.Cabecera.PMC
-                                            UPC_L2 = oArtItems.Cabecera.UPC
+                                            PMC_L2 = oArtItems.Article.PMC
+                                            UPC_L2 = oArtItems.Article.UPC
                                             nuevaFila.Precio = PMC_L2
                                             nuevaFila.Total = UPC_L2
                                             ' Contains keeps each code at most once in each list.
-                                            If oArtItems.Cabecera.Articulo_Trazabilidad AndAlso Not ltlote.Contains(oArtItems.Cabecera.Codigo) Then ltlote.Add(oArtItems.Cabecera.Codigo)
-                                            If oArtItems.Cabecera.Articulo_Con_Num_Serie AndAlso Not ltNumserie.Contains(oArtItems.Cabecera.Codigo) Then ltNumserie.Add(oArtItems.Cabecera.Codigo)
+                                            If oArtItems.Article.Articulo_Trazabilidad AndAlso Not ltlote.Contains(oArtItems.Article.Codigo) Then ltlote.Add(oArtItems.Article.Codigo)
+                                            If oArtItems.Article.Articulo_Con_Num_Serie AndAlso Not ltNumserie.Contains(oArtItems.Article.Codigo) Then ltNumserie.Add(oArtItems.Article.Codigo)
                                             If oArtItems.TieneParteFija = False Then
                                                 If UdsArea_L2 <> 0 And UdsArtItems_L2 <> 0 Then
                                                     nuevoTotal = (UdsArea_L1 * UdsArtItems_L1 * PMC_L1) / (UdsArea_L2 * UdsArtItems_L2) 'Los precios vienen sin girar
@@ -284,7 +284,7 @@ Partial Public Class LineItemValidator
                                                 ' The fixed quantity is read from the first line of
                                                 ' the item's own escandallo.
                                                 UdsFija_L3 = CType(oArtItems.Lin(1).Rows(0), CapaDatos.DsArticulos.Articulos_EscandallosRow).Unidades
-                                                UPC_L1 = oArtItems.Cabecera.Uds_Escandalladas
+                                                UPC_L1 = oArtItems.Article.Uds_Escandalladas
                                                 If UdsArea_L2 <> 0 And UdsArtItems_L2 <> 0 And UPC_L1 <> 0 Then
                                                     ' Example: 2*3*4*5/(1*2*10) = 6 with a fixed
                                                     ' quantity of 5 and item Uds_Escandalladas 10. Any
@@ -307,13 +307,13 @@ Partial Public Class LineItemValidator
                                 nuevaFila.CodArticulo = linEscandallo.Articulo
                                 UdsArea_L1 = Coeficiente
                                 UdsArtItems_L1 = linEscandallo.Unidades
-                                UdsArea_L2 = oArtContable.Cabecera.Uds_Escandalladas
-                                PMC_L2 = oArtitmen.Cabecera.PMC
-                                UPC_L2 = oArtitmen.Cabecera.UPC
+                                UdsArea_L2 = oArtContable.Article.Uds_Escandalladas
+                                PMC_L2 = oArtitmen.Article.PMC
+                                UPC_L2 = oArtitmen.Article.UPC
                                 nuevaFila.Precio = PMC_L2
                                 nuevaFila.Total = UPC_L2
-                                If oArtitmen.Cabecera.Articulo_Trazabilidad AndAlso Not ltlote.Contains(oArtitmen.Cabecera.Codigo) Then ltlote.Add(oArtitmen.Cabecera.Codigo)
-                                If oArtitmen.Cabecera.Articulo_Con_Num_Serie AndAlso Not ltNumserie.Contains(oArtitmen.Cabecera.Codigo) Then ltNumserie.Add(oArtitmen.Cabecera.Codigo)
+                                If oArtitmen.Article.Articulo_Trazabilidad AndAlso Not ltlote.Contains(oArtitmen.Article.Codigo) Then ltlote.Add(oArtitmen.Article.Codigo)
+                                If oArtitmen.Article.Articulo_Con_Num_Serie AndAlso Not ltNumserie.Contains(oArtitmen.Article.Codigo) Then ltNumserie.Add(oArtitmen.Article.Codigo)
                                 If oArtitmen.TieneParteFija = False Then
                                     If UdsArea_L2 <> 0 Then
                                         nuevoTotal = (UdsArea_L1 * UdsArtItems_L1) / (UdsArea_L2) 'Los precios vienen sin girar
@@ -325,7 +325,7 @@ Partial Public Class LineItemValidator
                                     ' from it, so Total still holds the component's UPC.
                                     linEscandallo2 = CType(oArtitmen.Lin(1).Rows(0), CapaDatos.DsArticulos.Articulos_EscandallosRow)
                                     UPC_L1 = linEscandallo2.Unidades
-                                    UPC_L2 = oArtitmen.Cabecera.Uds_Escandalladas
+                                    UPC_L2 = oArtitmen.Article.Uds_Escandalladas
                                     If UdsArea_L2 <> 0 And UPC_L2 <> 0 Then
                                         ' Example: 2*3*4/(6*2) = 2 with a fixed quantity of 4 and
                                         ' component Uds_Escandalladas 2.

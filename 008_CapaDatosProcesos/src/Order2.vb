@@ -2327,7 +2327,7 @@ Partial Public Class Order2
                      contexto._article = calcPerfil.ArticleRow
                      contexto._temporaryPrice = calcPerfil.TemporaryPriceRow
 
-                     Dim tarifaFactur As CapaDatos.DsArticulos.Articulos_TarifasFacturRow = ArticuloMantenimiento.yhr(linea.PLU, documento.PendingAmount)
+                     Dim tarifaFactur As CapaDatos.DsArticulos.Articulos_TarifasFacturRow = ArticuloMantenimiento.ObtenerTarifaFacturacion(linea.PLU, documento.PendingAmount)
                      Dim precioPactadoRow As CapaDatos.DsClientes.Clientes_PreciosPactadosArticulosRow = documento.__ne29486ee54f2209a0bab6d82(linea.PLU, fecha)
 
                      If tarifaFactur Is Nothing AndAlso precioPactadoRow Is Nothing Then

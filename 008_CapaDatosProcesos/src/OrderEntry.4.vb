@@ -553,7 +553,7 @@ Partial Public Class OrderEntry
         If AppConfiguration.abnm() AndAlso ArticleSelection.IsEnabled AndAlso (articulosTarifasFacturaRow Is Nothing AndAlso PrecioPactadoRow Is Nothing) Then
             ' Looked up only when both rows are missing, so if the caller passed one of them the
             ' other stays Nothing. These two rows feed only the supplier candidate.
-            articulosTarifasFacturaRow = ArticuloMantenimiento.yhr(ArticulosRow.Codigo, ArticleSelection.PendingAmount)
+            articulosTarifasFacturaRow = ArticuloMantenimiento.ObtenerTarifaFacturacion(ArticulosRow.Codigo, ArticleSelection.PendingAmount)
             PrecioPactadoRow = ArticleSelection.__ne29486ee54f2209a0bab6d82(ArticulosRow.Codigo, _sessionDate)
         End If
 

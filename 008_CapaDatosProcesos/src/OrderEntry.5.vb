@@ -106,7 +106,7 @@ Partial Public Class OrderEntry
 		Dim tariffRow As Articulos_TarifasFacturRow = Nothing
 		Dim agreedPriceRow As Clientes_PreciosPactadosArticulosRow = Nothing
 		If bsk.abnm() AndAlso Me.ArticleSelection.IsEnabled Then
-			tariffRow = ArticuloMantenimiento.yhr(articleCode, Me.ArticleSelection.PendingAmount)
+			tariffRow = ArticuloMantenimiento.ObtenerTarifaFacturacion(articleCode, Me.ArticleSelection.PendingAmount)
 			agreedPriceRow = Me.ArticleSelection.__ne29486ee54f2209a0bab6d82(articleCode, _sessionDate)
 		End If
 

@@ -31,7 +31,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14128), 9999991D, 99999910D)
             Else
                 nValor = PromoSettings.PluRegalo1
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo2" AndAlso PromoSettings.PluRegalo2 > 0 Then
@@ -41,7 +41,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999992D)
             Else
                 nValor = PromoSettings.PluRegalo2
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo3" AndAlso PromoSettings.PluRegalo3 > 0 Then
@@ -50,7 +50,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999993D)
             Else
                 nValor = PromoSettings.PluRegalo3
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo4" AndAlso PromoSettings.PluRegalo4 > 0 Then
@@ -59,7 +59,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999994D)
             Else
                 nValor = PromoSettings.PluRegalo4
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo5" AndAlso PromoSettings.PluRegalo5 > 0 Then
@@ -68,7 +68,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999995D)
             Else
                 nValor = PromoSettings.PluRegalo5
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo6" AndAlso PromoSettings.PluRegalo6 > 0 Then
@@ -77,7 +77,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999996D)
             Else
                 nValor = PromoSettings.PluRegalo6
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo7" AndAlso PromoSettings.PluRegalo7 > 0 Then
@@ -86,7 +86,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999997D)
             Else
                 nValor = PromoSettings.PluRegalo7
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo8" AndAlso PromoSettings.PluRegalo8 > 0 Then
@@ -95,7 +95,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999998D)
             Else
                 nValor = PromoSettings.PluRegalo8
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo9" AndAlso PromoSettings.PluRegalo9 > 0 Then
@@ -104,7 +104,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999999D)
             Else
                 nValor = PromoSettings.PluRegalo9
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo10" AndAlso PromoSettings.PluRegalo10 > 0 Then
@@ -115,7 +115,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 99999910D)
             Else
                 nValor = PromoSettings.PluRegalo10
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
     End Sub

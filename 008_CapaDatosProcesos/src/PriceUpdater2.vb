@@ -95,7 +95,7 @@ Partial Public Class PriceUpdater2
 
             If bMB.Leer(Codigo) Then
 
-                With bMB.FilaArticulo
+                With bMB.Article
 
                     If .Cambiar_PVP_Entrar_AlbaC Then
 

@@ -122,12 +122,12 @@ Partial Public Class ProfileLineValidator
                     ' sets the message and clears Descripcion. If nDptoPerfil is zero or less,
                     ' neither branch runs, so no error is raised and no article settings are
                     ' copied.
-                    If nDptoPerfil > 0 And DtArti.Articulos.Cod_Depto_Venta = nDptoPerfil Then
-                        If DtArti.Articulos.Es_Articulo_Vendible_TPV Then
-                            If Not DtArti.Articulos.Articulo_Inactivo Then
+                    If nDptoPerfil > 0 And DtArti.Article.Cod_Depto_Venta = nDptoPerfil Then
+                        If DtArti.Article.Es_Articulo_Vendible_TPV Then
+                            If Not DtArti.Article.Articulo_Inactivo Then
                                 ' Only an article that passes all three checks has its settings
                                 ' copied onto the profile line.
-                                Call ActuaArticuloPerfil(Articulos_Perfil, DtArti.Articulos)
+                                Call ActuaArticuloPerfil(Articulos_Perfil, DtArti.Article)
                             Else
                                 ' Descripcion is cleared on every rejection so the line does not
                                 ' keep the text of a previously accepted article.

@@ -1275,15 +1275,15 @@ Partial Public Class SalesNoteMaintenance
 
                 If Art.Leer(LineaActual.Articulo) Then
                     ' A product/service value of 0 on the article defaults to 1 on the line.
-                    If Art.Datos.Producto_Servicio = 0 Then
+                    If Art.Article.Producto_Servicio = 0 Then
                         LineaActual.Producto_Servicio = 1
                     Else
-                        LineaActual.Producto_Servicio = Art.Datos.Producto_Servicio
+                        LineaActual.Producto_Servicio = Art.Article.Producto_Servicio
                     End If
 
-                    LineaActual.RegimenIvaForzado = Art.Datos.RegimenIvaForzado
+                    LineaActual.RegimenIvaForzado = Art.Article.RegimenIvaForzado
 
-                    If Art.EsFraccionado() Then
+                    If Art.TieneParteFija() Then
                         gerror = Traducs.Traducs.Traduc(5919)
                         Exit Sub
                     End If
@@ -1298,24 +1298,24 @@ Partial Public Class SalesNoteMaintenance
                     ' rejected. If several apply, the last check in this order decides the
                     ' message.
                     If Not _CopiandoComanda OrElse Not AppConfig.Modulos.Hosteleria Then
-                        If Art.Datos.CodigoAsocPack > 0 Then
+                        If Art.Article.CodigoAsocPack > 0 Then
                             MensajeVenta = Traducs.Traducs.Traduc(15425)
                         End If
 
-                        If Art.Datos.CodigoAsocMenu > 0 Then
+                        If Art.Article.CodigoAsocMenu > 0 Then
                             MensajeVenta = Traducs.Traducs.Traduc(15426)
                         End If
 
-                        If Art.Datos.CodigoAsocFastFood > 0 Then
+                        If Art.Article.CodigoAsocFastFood > 0 Then
                             MensajeVenta = Traducs.Traducs.Traduc(15427)
                         End If
                     End If
 
-                    If Art.Datos.CodigoAsocTratamiento > 0 Then
+                    If Art.Article.CodigoAsocTratamiento > 0 Then
                         MensajeVenta = Traducs.Traducs.Traduc(15428)
                     End If
 
-                    If Art.Datos.CodigoAsocBono > 0 Then
+                    If Art.Article.CodigoAsocBono > 0 Then
                         MensajeVenta = Traducs.Traducs.Traduc(15429)
                     End If
 
@@ -1328,27 +1328,27 @@ Partial Public Class SalesNoteMaintenance
                     ' lines whose Albaran_Tpv is 0. Other lines keep the values they arrived with.
                     If LineaActual.Albaran_Tpv = 0 Then
 
-                        If Not Art.Datos.Es_Articulo_Vendible_Gestion Then
+                        If Not Art.Article.Es_Articulo_Vendible_Gestion Then
                             gerror = Traducs.Traducs.Traduc(5920)
                             Exit Sub
                         End If
-                        If Art.Datos.Articulo_Inactivo Then
+                        If Art.Article.Articulo_Inactivo Then
                             gerror = Traducs.Traducs.Traduc(14890)
                             Exit Sub
                         End If
 
-                        If Art.Datos.Bloqueo_Ventas Then
-                            If Art.Datos.Motivo_Bloqueo_Ventas.Trim = "" Then
+                        If Art.Article.Bloqueo_Ventas Then
+                            If Art.Article.Motivo_Bloqueo_Ventas.Trim = "" Then
                                 gerror = Traducs.Traducs.Traduc(5921)
                             Else
-                                gerror = Art.Datos.Motivo_Bloqueo_Ventas
+                                gerror = Art.Article.Motivo_Bloqueo_Ventas
                             End If
                             Exit Sub
                         End If
 
-                        LineaActual.Descripcion = Art.Datos.Descripcion
+                        LineaActual.Descripcion = Art.Article.Descripcion
 
-                        If AppState.GeneralParams.Activar_Trazabilidad AndAlso Art.Datos.Articulo_Trazabilidad Then
+                        If AppState.GeneralParams.Activar_Trazabilidad AndAlso Art.Article.Articulo_Trazabilidad Then
                             LineaActual.Articulo_Con_Trazabilidad = True
                             ' A traceable article starts with no lot, so the later traceability
                             ' check forces one to be entered.
@@ -1358,13 +1358,13 @@ Partial Public Class SalesNoteMaintenance
                             LineaActual.Num_Lote = ""
                         End If
 
-                        If Art.Datos.Activar_Coste_Manual_En_Ventas Then
-                            LineaActual.Coste_PMC_Unitario = Art.Datos.Coste_Manual
-                            LineaActual.Coste_UPC_Unitario = Art.Datos.Coste_Manual
+                        If Art.Article.Activar_Coste_Manual_En_Ventas Then
+                            LineaActual.Coste_PMC_Unitario = Art.Article.Coste_Manual
+                            LineaActual.Coste_UPC_Unitario = Art.Article.Coste_Manual
                         Else
                             If AppState.GeneralParams.PrecioCosteBeneficio_PorArticulo_PorAlmacen = 1 Then
-                                LineaActual.Coste_PMC_Unitario = Art.Datos.PMC
-                                LineaActual.Coste_UPC_Unitario = Art.Datos.UPC
+                                LineaActual.Coste_PMC_Unitario = Art.Article.PMC
+                                LineaActual.Coste_UPC_Unitario = Art.Article.UPC
                             Else
                                 Dim CostePMC As Decimal = Nothing
                                 Dim CosteUPC As Decimal = Nothing
@@ -1378,30 +1378,30 @@ Partial Public Class SalesNoteMaintenance
 
                         ' Mode 1 uses a fixed green-point amount and mode 2 a percentage. Any
                         ' other mode leaves both fields as they were.
-                        If Art.Datos.PuntoVerde_Por_Importe_Porcentaje = 1 Then
-                            LineaActual.Importe_Punto_Verde = Art.Datos.PuntoVerde_Importe
+                        If Art.Article.PuntoVerde_Por_Importe_Porcentaje = 1 Then
+                            LineaActual.Importe_Punto_Verde = Art.Article.PuntoVerde_Importe
                             LineaActual.Porcen_Punto_Verde = 0
                         End If
-                        If Art.Datos.PuntoVerde_Por_Importe_Porcentaje = 2 Then
+                        If Art.Article.PuntoVerde_Por_Importe_Porcentaje = 2 Then
                             LineaActual.Importe_Punto_Verde = 0
-                            LineaActual.Porcen_Punto_Verde = Art.Datos.PuntoVerde_Porcentaje
+                            LineaActual.Porcen_Punto_Verde = Art.Article.PuntoVerde_Porcentaje
                         End If
 
-                        LineaActual.Punto_Verde_IncluidoEnPrecio = Art.Datos.PuntoVerde_IncluirEnElPrecio
+                        LineaActual.Punto_Verde_IncluidoEnPrecio = Art.Article.PuntoVerde_IncluirEnElPrecio
 
                         'Precios de los artículos
                         Dim Precio_EnDelegacion As Decimal
                         Dim Dto1_EnDelegacion As Decimal
                         Dim Dto2_EnDelegacion As Decimal
 
-                        GetPrecioFromCodigo(Art.Datos.Codigo, gerror, Precio_EnDelegacion, Dto1_EnDelegacion, Dto2_EnDelegacion, "")
+                        GetPrecioFromCodigo(Art.Article.Codigo, gerror, Precio_EnDelegacion, Dto1_EnDelegacion, Dto2_EnDelegacion, "")
 
                         LineaActual.Precio = Precio_EnDelegacion
                         LineaActual.Dto1 = Dto1_EnDelegacion
                         LineaActual.Dto2 = Dto2_EnDelegacion
 
                         If SerieActual.Iva_Articulo_o_Iva_Cliente_Ventas = 1 Then
-                            CodigoIVA = Art.Datos.Codigo_IVA_Venta
+                            CodigoIVA = Art.Article.Codigo_IVA_Venta
                         End If
 
                         If SerieActual.Iva_Articulo_o_Iva_Cliente_Ventas = 2 Then
@@ -1439,16 +1439,16 @@ Partial Public Class SalesNoteMaintenance
 
                     End If
 
-                    If AppState.GeneralParams.Activar_NumerosDeSerie And Art.Datos.Articulo_Con_Num_Serie Then
+                    If AppState.GeneralParams.Activar_NumerosDeSerie And Art.Article.Articulo_Con_Num_Serie Then
                         LineaActual.Articulo_NSerie = True
                     Else
                         LineaActual.Articulo_NSerie = False
                     End If
 
                     If AppConfiguration.IsPackageFeatureEnabled() Then
-                        LineaActual.Articulo_TyC = Art.Datos.Articulo_TyC
+                        LineaActual.Articulo_TyC = Art.Article.Articulo_TyC
 
-                        LineaActual.Temporada = Art.Datos.Temporada
+                        LineaActual.Temporada = Art.Article.Temporada
                         LineaActual.Temporada_Actual = _TemporadaActiva
                     End If
 
@@ -1605,15 +1605,15 @@ Partial Public Class SalesNoteMaintenance
         If ArticulosN1.Leer(ArticuloBuscar) Then
 
             ' An inventoriable article is never expanded, even when it has a recipe.
-            If ArticulosN1.Datos.Es_Inventariable Then
+            If ArticulosN1.Article.Es_Inventariable Then
 
-                If ArticulosN1.Datos.Articulo_Trazabilidad Then
+                If ArticulosN1.Article.Articulo_Trazabilidad Then
                     ' The top-level article is added without a duplicate check. The lower levels
                     ' check Contains before adding.
                     ArticulosConLote.Add(Articulo)
                 End If
 
-                If ArticulosN1.Datos.Articulo_Con_Num_Serie Then
+                If ArticulosN1.Article.Articulo_Con_Num_Serie Then
                     ArticulosConNSerie.Add(Articulo)
                 End If
 
@@ -1622,13 +1622,13 @@ Partial Public Class SalesNoteMaintenance
                 rowRetorno.CodArticulo = Articulo
                 ' Precio receives PMC and Total receives UPC. The same mapping is used for every
                 ' row this function returns.
-                rowRetorno.Precio = ArticulosN1.Datos.PMC
-                rowRetorno.Total = ArticulosN1.Datos.UPC
-                If ArticulosN1.EsFraccionado() Then
+                rowRetorno.Precio = ArticulosN1.Article.PMC
+                rowRetorno.Total = ArticulosN1.Article.UPC
+                If ArticulosN1.TieneParteFija() Then
                     ' A fractional article is expected to have at least one recipe row. Only the
                     ' first row is used, and Rows(0) throws if the table is empty.
                     Dim UdsN1 As Decimal = CType(ArticulosN1.Lin(1).Rows(0), DsArticulos.Articulos_EscandallosRow).Unidades
-                    Dim UdsEscandalladasN12 As Decimal = ArticulosN1.Datos.Uds_Escandalladas
+                    Dim UdsEscandalladasN12 As Decimal = ArticulosN1.Article.Uds_Escandalladas
                     Dim ResultadoDiv As Decimal
                     If UdsEscandalladasN12 <> 0 Then
                         ResultadoDiv = UdsN1 / UdsEscandalladasN12
@@ -1660,7 +1660,7 @@ Partial Public Class SalesNoteMaintenance
                             ArticuloIncluido = False
                         End If
 
-                        If ArticulosN2.TieneEscandallo() = False AndAlso ArticulosN2.Datos.Es_Inventariable = False Then
+                        If ArticulosN2.TieneEscandallo() = False AndAlso ArticulosN2.Article.Es_Inventariable = False Then
                             ArticuloIncluido = False
                         End If
 
@@ -1669,7 +1669,7 @@ Partial Public Class SalesNoteMaintenance
                             ' Only a non-inventoriable component with a recipe that is not a sales
                             ' pack is expanded one more level. Every other included component
                             ' becomes a leaf row.
-                            If ArticulosN2.TieneEscandallo() And Not ArticulosN2.EsPackVenta() And Not ArticulosN2.Datos.Es_Inventariable Then
+                            If ArticulosN2.TieneEscandallo() And Not ArticulosN2.TieneParteVariable() And Not ArticulosN2.Article.Es_Inventariable Then
 
                                 For Each RowLineasN2 In ArticulosN2.Lin(1).Select()
 
@@ -1691,21 +1691,21 @@ Partial Public Class SalesNoteMaintenance
 
                                             Dim UdsTotales As Decimal = Unidades
                                             Dim UdsN1 As Decimal = RowLineas.Unidades
-                                            Dim UdsEscandalladasN12 As Decimal = ArticulosN1.Datos.Uds_Escandalladas
+                                            Dim UdsEscandalladasN12 As Decimal = ArticulosN1.Article.Uds_Escandalladas
                                             Dim UdsN2 As Decimal = RowLineasN2.Unidades
-                                            Dim UdsEscandalladasN22 As Decimal = ArticulosN2.Datos.Uds_Escandalladas
-                                            Dim Precio As Decimal = ArticulosN3.Datos.PMC
-                                            Dim Total As Decimal = ArticulosN3.Datos.UPC
+                                            Dim UdsEscandalladasN22 As Decimal = ArticulosN2.Article.Uds_Escandalladas
+                                            Dim Precio As Decimal = ArticulosN3.Article.PMC
+                                            Dim Total As Decimal = ArticulosN3.Article.UPC
                                             rowRetorno.Precio = Precio
                                             rowRetorno.Total = Total
-                                            If ArticulosN3.Datos.Articulo_Trazabilidad AndAlso ArticulosConLote.Contains(ArticulosN3.Datos.Codigo) = False Then
-                                                ArticulosConLote.Add(ArticulosN3.Datos.Codigo)
+                                            If ArticulosN3.Article.Articulo_Trazabilidad AndAlso ArticulosConLote.Contains(ArticulosN3.Article.Codigo) = False Then
+                                                ArticulosConLote.Add(ArticulosN3.Article.Codigo)
                                             End If
 
-                                            If ArticulosN3.Datos.Articulo_Con_Num_Serie AndAlso ArticulosConNSerie.Contains(ArticulosN3.Datos.Codigo) = False Then
-                                                ArticulosConNSerie.Add(ArticulosN3.Datos.Codigo)
+                                            If ArticulosN3.Article.Articulo_Con_Num_Serie AndAlso ArticulosConNSerie.Contains(ArticulosN3.Article.Codigo) = False Then
+                                                ArticulosConNSerie.Add(ArticulosN3.Article.Codigo)
                                             End If
-                                            If ArticulosN3.EsFraccionado() = False Then
+                                            If ArticulosN3.TieneParteFija() = False Then
                                                 If UdsEscandalladasN12 <> 0 And UdsEscandalladasN22 <> 0 Then
                                                     ' Worked example: 2 units of the parent, a parent
                                                     ' recipe line of 4 units over a parent
@@ -1720,7 +1720,7 @@ Partial Public Class SalesNoteMaintenance
                                                 End If
                                             Else
                                                 Dim UdsN3 As Decimal = CType(ArticulosN3.Lin(1).Rows(0), DsArticulos.Articulos_EscandallosRow).Unidades
-                                                Dim UdsEscandalladasN32 As Decimal = ArticulosN3.Datos.Uds_Escandalladas
+                                                Dim UdsEscandalladasN32 As Decimal = ArticulosN3.Article.Uds_Escandalladas
                                                 If UdsEscandalladasN12 <> 0 And UdsEscandalladasN22 <> 0 And UdsEscandalladasN32 <> 0 Then
                                                     ' A fractional leaf also multiplies by its own first
                                                     ' recipe line over its own Uds_Escandalladas.
@@ -1748,20 +1748,20 @@ Partial Public Class SalesNoteMaintenance
 
                                 Dim UdsTotales As Decimal = Unidades
                                 Dim UdsN1 As Decimal = RowLineas.Unidades
-                                Dim UdsEscandalladasN12 As Decimal = ArticulosN1.Datos.Uds_Escandalladas
-                                Dim Precio As Decimal = ArticulosN2.Datos.PMC
-                                Dim Total As Decimal = ArticulosN2.Datos.UPC
+                                Dim UdsEscandalladasN12 As Decimal = ArticulosN1.Article.Uds_Escandalladas
+                                Dim Precio As Decimal = ArticulosN2.Article.PMC
+                                Dim Total As Decimal = ArticulosN2.Article.UPC
 
                                 rowRetorno.Precio = Precio
                                 rowRetorno.Total = Total
 
-                                If ArticulosN2.Datos.Articulo_Trazabilidad AndAlso ArticulosConLote.Contains(ArticulosN2.Datos.Codigo) = False Then
-                                    ArticulosConLote.Add(ArticulosN2.Datos.Codigo)
+                                If ArticulosN2.Article.Articulo_Trazabilidad AndAlso ArticulosConLote.Contains(ArticulosN2.Article.Codigo) = False Then
+                                    ArticulosConLote.Add(ArticulosN2.Article.Codigo)
                                 End If
-                                If ArticulosN2.Datos.Articulo_Con_Num_Serie AndAlso ArticulosConNSerie.Contains(ArticulosN2.Datos.Codigo) = False Then
-                                    ArticulosConNSerie.Add(ArticulosN2.Datos.Codigo)
+                                If ArticulosN2.Article.Articulo_Con_Num_Serie AndAlso ArticulosConNSerie.Contains(ArticulosN2.Article.Codigo) = False Then
+                                    ArticulosConNSerie.Add(ArticulosN2.Article.Codigo)
                                 End If
-                                If ArticulosN2.EsFraccionado() = False Then
+                                If ArticulosN2.TieneParteFija() = False Then
                                     If UdsEscandalladasN12 <> 0 Then
                                         ' One-level share of the parent quantity. For example, 3
                                         ' units of the parent, a recipe line of 5 and a parent
@@ -1773,7 +1773,7 @@ Partial Public Class SalesNoteMaintenance
                                 Else
                                     Dim RowLineasN1 As DsArticulos.Articulos_EscandallosRow = CType(ArticulosN2.Lin(1).Rows(0), DsArticulos.Articulos_EscandallosRow)
                                     Dim UdsEscandalladasN22 As Decimal = RowLineasN1.Unidades
-                                    Dim UdsEscandalladasN32 As Decimal = ArticulosN2.Datos.Uds_Escandalladas
+                                    Dim UdsEscandalladasN32 As Decimal = ArticulosN2.Article.Uds_Escandalladas
                                     If UdsEscandalladasN12 <> 0 And UdsEscandalladasN32 <> 0 Then
                                         ' A fractional component scales by its first recipe line
                                         ' over its own Uds_Escandalladas. For example,

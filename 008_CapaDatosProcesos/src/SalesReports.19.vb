@@ -395,7 +395,7 @@ Partial Public Class SalesReports
                     encontrado = True
                 Next
                 If Not encontrado Then
-                    descripcion = ArticuloMantenimiento.yfu(filaInventario.CodArticulo)
+                    descripcion = ArticuloMantenimiento.ObtenerDescripcionPLU(filaInventario.CodArticulo)
                     dtStock.aqsu(filaInventario.CodArticulo, descripcion, filaInventario.SA, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, False)
                 End If
             Next
@@ -410,7 +410,7 @@ Partial Public Class SalesReports
                     encontrado = True
                 Next
                 If Not encontrado Then
-                    descripcion = ArticuloMantenimiento.yfu(filaInventario.CodArticulo)
+                    descripcion = ArticuloMantenimiento.ObtenerDescripcionPLU(filaInventario.CodArticulo)
                     dtStock.aqsu(filaInventario.CodArticulo, descripcion, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, 0D, filaInventario.SA, False)
                 End If
             Next
@@ -420,11 +420,11 @@ Partial Public Class SalesReports
             For Each filaStock In dtStock.Rows
                 ' A single ArticuloMantenimiento instance is reused and re-read for each row.
                 ' Scaling applies only when Leer succeeds and yfb() returns True.
-                If articulo.Leer(New Object() {filaStock.Codigo}) AndAlso articulo.yfb() Then
+                If articulo.Leer(New Object() {filaStock.Codigo}) AndAlso articulo.TieneParteFija() Then
                     ' This expects Lin(1) to hold at least one row whenever yfb() is True. Only
                     ' the first row's Unidades is used.
                     udsEscandallo = CType(articulo.Lin(1).Rows(0), CapaDatos.DsArticulos.Articulos_EscandallosRow).Unidades
-                    udsEscandalladas = articulo.yby.Uds_Escandalladas
+                    udsEscandalladas = articulo.Article.Uds_Escandalladas
                     If udsEscandalladas <> 0D AndAlso udsEscandallo <> 0D Then
                         ' The factor is udsEscandallo / udsEscandalladas. For example, 2 and 8
                         ' give 0.25, so 40 units sold become 10. When either value is zero the

@@ -328,7 +328,7 @@ Public Class SalesReports
                             ReDim Preserve TArt(TCantPLU)
                         End If
                         TPLU(TCantPLU) = TUCantPLU 'Asigna el numero del PLU
-                        TArt(TCantPLU) = ArticuloMantenimiento.yfu(TUCantPLU)
+                        TArt(TCantPLU) = ArticuloMantenimiento.ObtenerDescripcionPLU(TUCantPLU)
                     End If
                 Next
                 For PLUr2 As Integer = 0 To TCantPLU

@@ -172,7 +172,7 @@ Partial Class SalesReports
 
          For Each drMovPlus In dtEntradaPLU.Select
             ndxTerminal = TerminalMaintenanceValidator.akdy(drMovPlus("Terminal"))
-            lsNomArti = ArticuloMantenimiento.yfu(drMovPlus("PLU"))
+            lsNomArti = ArticuloMantenimiento.ObtenerDescripcionPLU(drMovPlus("PLU"))
             ' Rows are ordered by terminal, then PLU. For example, (1,10), (1,11), (2,10) give
             ' three group numbers, because PLU 10 on terminal 2 is not consecutive with terminal
             ' 1.

@@ -242,21 +242,21 @@ Partial Public Class SalesReports3
                         ' 1 to 5, the rate stays 0 and no row is written for that product and
                         ' waiter.
                         If zFicPLUs.Leer(zPLUs(i)) Then
-                            zProdComision = zFicPLUs.yby.Es_Comisionable
+                            zProdComision = zFicPLUs.Article.Es_Comisionable
                             If zRowCamarero.Tipo_Comision = 1 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision1
+                                zPorComision = zFicPLUs.Article.Por_Comision1
                             End If
                             If zRowCamarero.Tipo_Comision = 2 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision2
+                                zPorComision = zFicPLUs.Article.Por_Comision2
                             End If
                             If zRowCamarero.Tipo_Comision = 3 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision3
+                                zPorComision = zFicPLUs.Article.Por_Comision3
                             End If
                             If zRowCamarero.Tipo_Comision = 4 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision4
+                                zPorComision = zFicPLUs.Article.Por_Comision4
                             End If
                             If zRowCamarero.Tipo_Comision = 5 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision5
+                                zPorComision = zFicPLUs.Article.Por_Comision5
                             End If
                         End If
 
@@ -388,21 +388,21 @@ Partial Public Class SalesReports3
                         zProdComision = False
 
                         If zFicPLUs.Leer(zPLUs(i)) Then
-                            zProdComision = zFicPLUs.yby.Es_Comisionable
+                            zProdComision = zFicPLUs.Article.Es_Comisionable
                             If zRowCamarero.Tipo_Comision = 1 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision1
+                                zPorComision = zFicPLUs.Article.Por_Comision1
                             End If
                             If zRowCamarero.Tipo_Comision = 2 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision2
+                                zPorComision = zFicPLUs.Article.Por_Comision2
                             End If
                             If zRowCamarero.Tipo_Comision = 3 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision3
+                                zPorComision = zFicPLUs.Article.Por_Comision3
                             End If
                             If zRowCamarero.Tipo_Comision = 4 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision4
+                                zPorComision = zFicPLUs.Article.Por_Comision4
                             End If
                             If zRowCamarero.Tipo_Comision = 5 Then
-                                zPorComision = zFicPLUs.yby.Por_Comision5
+                                zPorComision = zFicPLUs.Article.Por_Comision5
                             End If
                         End If
 

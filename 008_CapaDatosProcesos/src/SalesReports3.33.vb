@@ -300,7 +300,7 @@ Partial Public Class SalesReports3
                 ' Combined items take the description stored on the sale line. Other items take
                 ' the product description by PLU.
                 If drLinea.PLU_Aux_Combinado = 0 Then
-                    Descripcion = ArticuloMantenimiento.yfu(PLUAnt)
+                    Descripcion = ArticuloMantenimiento.ObtenerDescripcionPLU(PLUAnt)
                 Else
                     Descripcion = drLinea.Descripcion
                 End If

@@ -296,7 +296,7 @@ Partial Public Class SalesReports3
                         ReDim Preserve sfDes(_loop1)
                     End If
                     sfPLU(_loop1) = sAux
-                    sfDes(_loop1) = ArticuloMantenimiento.DescripcionArticulo(sAux)
+                    sfDes(_loop1) = ArticuloMantenimiento.ObtenerDescripcionPLU(sAux)
 
                 End If
 

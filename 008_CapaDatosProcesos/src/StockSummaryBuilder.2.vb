@@ -205,14 +205,14 @@ Partial Public Class StockSummaryBuilder
                     ' If the article or its purchase VAT code cannot be read, the valuation stays
                     ' net.
                     If _Articulo.Leer(Fila.CodArticulo) Then
-                        If _CodigoIVA.Leer(_Articulo.yby.Cod_IVA_Compra) Then
+                        If _CodigoIVA.Leer(_Articulo.Article.Cod_IVA_Compra) Then
                             K = Fila.Valoracion * (1 + _CodigoIVA.aikm.Iva / 100)
                             Fila.Valoracion = zDecimales.FPrecio(K)
                         End If
                     End If
                 Case 3
                     If _Articulo.Leer(Fila.CodArticulo) Then
-                        If _CodigoIVA.Leer(_Articulo.yby.Cod_IVA_Compra) Then
+                        If _CodigoIVA.Leer(_Articulo.Article.Cod_IVA_Compra) Then
                             K = Fila.Valoracion * (1 + (_CodigoIVA.aikm.Iva + _CodigoIVA.aikm.Recargo) / 100)
                             Fila.Valoracion = zDecimales.FPrecio(K)
                         End If
@@ -223,14 +223,14 @@ Partial Public Class StockSummaryBuilder
                         Dim recargo As Decimal = 0
                         ' If the VAT code is not found, both rates stay 0, so the valuation is
                         ' only passed through zDecimales.FPrecio.
-                        If _CodigoIVA.Leer(_Articulo.yby.Cod_IVA_Compra) Then
+                        If _CodigoIVA.Leer(_Articulo.Article.Cod_IVA_Compra) Then
                             ivaCompra = _CodigoIVA.aikm.Iva
                             recargo = _CodigoIVA.aikm.Recargo
                         End If
 
                         Dim sumatorioIvaYRecargo As Decimal = ivaCompra
 
-                        Dim proveedor As Decimal = _Articulo.yby.Proveedor_Por_Defecto
+                        Dim proveedor As Decimal = _Articulo.Article.Proveedor_Por_Defecto
                         ' The proveedor > 0 check skips the supplier lookup when there is no
                         ' default supplier. A failed lookup means no surcharge is added.
                         Dim proveedorTieneRE As Boolean = proveedor > 0 AndAlso _Proveedores.Leer(proveedor) AndAlso
@@ -254,7 +254,7 @@ Partial Public Class StockSummaryBuilder
             If DejarLinea = False Then
                 ' Rows for which ArticuloMantenimiento.ygs returns True are removed, even when
                 ' they have stock.
-                If ArticuloMantenimiento.ygs(Fila.CodArticulo) Then
+                If ArticuloMantenimiento.IsInactive(Fila.CodArticulo) Then
                     Lin.Delete()
                 End If
             End If

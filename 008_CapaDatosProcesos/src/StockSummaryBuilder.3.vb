@@ -300,7 +300,7 @@ Partial Public Class StockSummaryBuilder
             Select Case tipoValoracion
                 Case 2      'Valorar A precios marcados en Factura + IVA
                     If articulo.Leer(fila.CodArticulo) Then
-                        codIva = articulo.yby.Cod_IVA_Compra
+                        codIva = articulo.Article.Cod_IVA_Compra
                         If tipoIva.Leer(codIva) Then
                             ' Example: valuation 100 with Iva 21 gives 100 * 1.21 = 121. If the
                             ' article or its purchase VAT code cannot be read, the valuation stays
@@ -312,7 +312,7 @@ Partial Public Class StockSummaryBuilder
 
                 Case 3      'Valorar A precios marcados en factura + IVA + Recargo
                     If articulo.Leer(fila.CodArticulo) Then
-                        codIva = articulo.yby.Cod_IVA_Compra
+                        codIva = articulo.Article.Cod_IVA_Compra
                         If tipoIva.Leer(codIva) Then
                             ' Surcharge is always added here. Example: 100 with Iva 21 and Recargo
                             ' 5.2 gives 126.2.
@@ -327,7 +327,7 @@ Partial Public Class StockSummaryBuilder
                         ' article's rates. The valuation is then only passed through FPrecio.
                         pctIva = 0
                         pctRecargo = 0
-                        codIva = articulo.yby.Cod_IVA_Compra
+                        codIva = articulo.Article.Cod_IVA_Compra
                         If tipoIva.Leer(codIva) Then
                             pctIva = tipoIva.aikm.Iva
                             pctRecargo = tipoIva.aikm.Recargo
@@ -336,8 +336,8 @@ Partial Public Class StockSummaryBuilder
                         ' The surcharge is added only when the default supplier code is above 0,
                         ' the supplier can be read, and it has Recargo_Equivalencia set. Otherwise
                         ' only VAT applies.
-                        If articulo.yby.Proveedor_Por_Defecto > 0 Then
-                            If proveedor.Leer(articulo.yby.Proveedor_Por_Defecto) Then
+                        If articulo.Article.Proveedor_Por_Defecto > 0 Then
+                            If proveedor.Leer(articulo.Article.Proveedor_Por_Defecto) Then
                                 If proveedor.ajdy.Recargo_Equivalencia Then
                                     porcentaje = porcentaje + pctRecargo
                                 End If
@@ -360,7 +360,7 @@ Partial Public Class StockSummaryBuilder
             End If
             ' Rows for which ygs returns True are dropped whatever their stock. This check runs
             ' only on rows that survived the zero-stock check.
-            If borrada = False AndAlso ArticuloMantenimiento.ygs(fila.CodArticulo) = True Then
+            If borrada = False AndAlso ArticuloMantenimiento.IsInactive(fila.CodArticulo) = True Then
                 fila.Delete()
             End If
         Next

@@ -268,8 +268,8 @@ Partial Public Class StockSummaryBuilder
 			For Each RLin_Art_TMP As CapaDatos.DsArticulos.ArticulosRow In tabla.Select
 				'Hace que se vuelva a recalcular el codigo y lo graba
 				If BufferLotes.Leer(RLin_Art_TMP.Codigo) Then
-					BufferLotes.ycm = False 'Evita que se vuelva a poner el modo borrado (de fondo.Fill())
-					BufferLotes.yco = True 'Para que recalcule el código de barras
+					BufferLotes.ModoBorrado = False 'Evita que se vuelva a poner el modo borrado (de fondo.Fill())
+					BufferLotes.RecalcularCodigoBarras = True 'Para que recalcule el código de barras
 					BufferLotes.Grabar(False, True, True, True)
 
 					' Progress is reported only for articles that Leer found.

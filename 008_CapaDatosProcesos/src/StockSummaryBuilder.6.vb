@@ -94,16 +94,16 @@ Partial Public Class StockSummaryBuilder
 
                 ' description is reloaded for every line, so the prefix and suffix below are
                 ' applied once per new row and never stack.
-                description = article.ArticleRow.Descripcion
+                description = article.Article.Descripcion
 
                 ' Both limits are inclusive. When groupBy is neither 1 nor 2, no range filter
                 ' applies and Selector is never set.
                 If groupBy = 1 Then
-                    If article.ArticleRow.CodFamilia < selectorFrom Or article.ArticleRow.CodFamilia > selectorTo Then Continue For
+                    If article.Article.CodFamilia < selectorFrom Or article.Article.CodFamilia > selectorTo Then Continue For
                 End If
 
                 If groupBy = 2 Then
-                    If article.ArticleRow.Cod_Depto_Venta < selectorFrom Or article.ArticleRow.Cod_Depto_Venta > selectorTo Then Continue For
+                    If article.Article.Cod_Depto_Venta < selectorFrom Or article.Article.Cod_Depto_Venta > selectorTo Then Continue For
                 End If
 
                 'comprobar que no hay sublíneas para el artículo navegando pr la BD
@@ -162,16 +162,16 @@ Partial Public Class StockSummaryBuilder
 
                     Select Case groupBy
                         Case 1
-                            profitRow.Selector = article.ArticleRow.CodFamilia
-                            familyRow = families.FindByCodigo(article.ArticleRow.CodFamilia)
+                            profitRow.Selector = article.Article.CodFamilia
+                            familyRow = families.FindByCodigo(article.Article.CodFamilia)
                             If Not familyRow Is Nothing Then
                                 profitRow.NombreSelector = familyRow.Descripcion
                             Else
                                 profitRow.NombreSelector = ""
                             End If
                         Case 2
-                            profitRow.Selector = article.ArticleRow.Cod_Depto_Venta
-                            departmentRow = departments.FindByCodigo(article.ArticleRow.Cod_Depto_Venta)
+                            profitRow.Selector = article.Article.Cod_Depto_Venta
+                            departmentRow = departments.FindByCodigo(article.Article.Cod_Depto_Venta)
                             If Not departmentRow Is Nothing Then
                                 profitRow.NombreSelector = departmentRow.Descripcion
                             Else

@@ -176,7 +176,7 @@ Partial Public Class StockSummaryBuilder
                         End If
                         articuloValido = False
                     Else
-                        articuloValido = ArticuloMantenimiento.yhy(idArticulo)
+                        articuloValido = ArticuloMantenimiento.ArticleExists(idArticulo)
                     End If
 
                     ' A valid article whose three returned values are all zero is also rejected,
@@ -276,7 +276,7 @@ Partial Public Class StockSummaryBuilder
                         End If
                         articuloValido = False
                     Else
-                        articuloValido = ArticuloMantenimiento.yhy(idArticulo)
+                        articuloValido = ArticuloMantenimiento.ArticleExists(idArticulo)
                         ' Only a resolved code updates codAnterior. A report for a failing line
                         ' therefore cites the last good code that came before it.
                         codAnterior = codActual
@@ -374,7 +374,7 @@ Partial Public Class StockSummaryBuilder
                         End If
                         articuloValido = False
                     Else
-                        articuloValido = ArticuloMantenimiento.yhy(idArticulo)
+                        articuloValido = ArticuloMantenimiento.ArticleExists(idArticulo)
                     End If
 
                     If articuloValido AndAlso valor1 = 0 AndAlso valor2 = 0 AndAlso valor3 = 0 Then

@@ -93,7 +93,7 @@ Partial Public Class StockSummaryBuilder
 
                     ' Rows whose item cannot be read, or that are neither inventariable nor
                     ' escandallado, are skipped with no error.
-                    If (Art.yby.Es_Inventariable) Or (Not Art.yby.Es_Inventariable And Art.yby.Es_Escandallado) Then
+                    If (Art.Article.Es_Inventariable) Or (Not Art.Article.Es_Inventariable And Art.Article.Es_Escandallado) Then
 
                         ' A new table is created for each input row, but i counts across the whole
                         ' batch. So Numero is unique over the batch, not per table.
@@ -205,8 +205,8 @@ Partial Public Class StockSummaryBuilder
 
                             Case MovementKind.VENTAS_O_FABRICACION
 
-                                Lin_Escandallo = Art.yez()
-                                Lin_EscandalloHijo = Art.yfo()
+                                Lin_Escandallo = Art.TieneEscandallo()
+                                Lin_EscandalloHijo = Art.TieneParteVariable()
 
                                 ' The flag is shared across the whole batch and must be reset for
                                 ' each input row. Otherwise one item without lines would block
@@ -224,7 +224,7 @@ Partial Public Class StockSummaryBuilder
                                     ' The item's own stock is booked unless yez() is true, yfo()
                                     ' is false and it is not inventariable. Only that combination
                                     ' is exploded into its component lines.
-                                    If ((Not Lin_Escandallo) Or (Lin_EscandalloHijo) Or (Lin_Escandallo And Art.yby.Es_Inventariable)) Then
+                                    If ((Not Lin_Escandallo) Or (Lin_EscandalloHijo) Or (Lin_Escandallo And Art.Article.Es_Inventariable)) Then
 
                                         If (Not Lin_EscandalloHijo) Then
 
@@ -248,7 +248,7 @@ Partial Public Class StockSummaryBuilder
 
                                             Decimal_Aux = DtRow.Uds
                                             Decimal_Aux2 = LineasAct.Unidades
-                                            Decimal_Aux3 = Art.yby.Uds_Escandalladas
+                                            Decimal_Aux3 = Art.Article.Uds_Escandalladas
 
                                             If Decimal_Aux3 <> 0 Then Decimal_Aux6 = (Decimal_Aux * Decimal_Aux2) / Decimal_Aux3 Else Decimal_Aux6 = 0
 
@@ -272,12 +272,12 @@ Partial Public Class StockSummaryBuilder
                                                 Lin_EscandalloHijo_Escandallo = True
                                                 ' This is reset for each component. A component with
                                                 ' yez() but no lines is skipped, not booked.
-                                                If Art_Aux.yez() AndAlso Art_Aux.Lin(1).Rows.Count = 0 Then Lin_EscandalloHijo_Escandallo = False
+                                                If Art_Aux.TieneEscandallo() AndAlso Art_Aux.Lin(1).Rows.Count = 0 Then Lin_EscandalloHijo_Escandallo = False
 
                                                 If Lin_EscandalloHijo_Escandallo Then
 
                                                     '' si el escandalloHijo tiene escanadallo ( y por lo tanto estructura )
-                                                    If Art_Aux.yez() And Not Art_Aux.yfo() And Not Art_Aux.yby.Es_Inventariable Then
+                                                    If Art_Aux.TieneEscandallo() And Not Art_Aux.TieneParteVariable() And Not Art_Aux.Article.Es_Inventariable Then
 
                                                         For Each LineasHH In Art_Aux.Lin(1).Select
 
@@ -287,7 +287,7 @@ Partial Public Class StockSummaryBuilder
 
                                                                 ' This is reset for each grandchild. A grandchild
                                                                 ' with yez() but no lines is skipped.
-                                                                If Art_Aux2.yez() AndAlso Art_Aux2.Lin(1).Rows.Count = 0 Then Lin_EscandalloHijo_EscandalloHijo = False
+                                                                If Art_Aux2.TieneEscandallo() AndAlso Art_Aux2.Lin(1).Rows.Count = 0 Then Lin_EscandalloHijo_EscandalloHijo = False
 
                                                                 If Lin_EscandalloHijo_EscandalloHijo Then
 
@@ -299,11 +299,11 @@ Partial Public Class StockSummaryBuilder
                                                                     '*************
                                                                     Decimal_Aux = DtRow.Uds
                                                                     Decimal_Aux2 = LineasH.Unidades
-                                                                    Decimal_Aux3 = Art.yby.Uds_Escandalladas
+                                                                    Decimal_Aux3 = Art.Article.Uds_Escandalladas
                                                                     Decimal_Aux4 = LineasHH.Unidades
-                                                                    Decimal_Aux5 = Art_Aux.yby.Uds_Escandalladas
+                                                                    Decimal_Aux5 = Art_Aux.Article.Uds_Escandalladas
 
-                                                                    If Not Art_Aux2.yfb() Then
+                                                                    If Not Art_Aux2.TieneParteFija() Then
                                                                         ' Grandchild quantity = sold units × line units ×
                                                                         ' grandchild line units / (recipe yield × component
                                                                         ' yield). Example: 2 sold, 3 per recipe yielding 1,
@@ -313,7 +313,7 @@ Partial Public Class StockSummaryBuilder
                                                                         If Decimal_Aux3 <> 0 And Decimal_Aux5 <> 0 Then Decimal_Aux6 = (Decimal_Aux * Decimal_Aux2 * Decimal_Aux4) / (Decimal_Aux3 * Decimal_Aux5) Else Decimal_Aux6 = 0
                                                                     Else
                                                                         Decimal_Aux7 = CType(Art_Aux2.Lin(1).Rows(0), DsArticulos.Articulos_EscandallosRow).Unidades
-                                                                        Decimal_Aux8 = Art_Aux2.yby.Uds_Escandalladas
+                                                                        Decimal_Aux8 = Art_Aux2.Article.Uds_Escandalladas
                                                                         ' When yfb() is true for the grandchild, a third
                                                                         ' factor comes from its first line. Example: the
                                                                         ' previous 12 with 1 unit per 2 gives 6. Any zero
@@ -340,11 +340,11 @@ Partial Public Class StockSummaryBuilder
                                                         Estadistica_DiariaRow.CodArticulo = LineasH.Articulo
                                                         Decimal_Aux = DtRow.Uds
                                                         Decimal_Aux2 = LineasH.Unidades
-                                                        Decimal_Aux3 = Art.yby.Uds_Escandalladas
+                                                        Decimal_Aux3 = Art.Article.Uds_Escandalladas
 
                                                         ' Without yfb() the component gets sold units × line
                                                         ' units / recipe yield. Example: 4 × 1 / 2 = 2.
-                                                        If Not Art_Aux.yfb() Then
+                                                        If Not Art_Aux.TieneParteFija() Then
                                                             If Decimal_Aux3 <> 0 Then Decimal_Aux6 = (Decimal_Aux * Decimal_Aux2) / Decimal_Aux3 Else Decimal_Aux6 = 0
                                                         Else
 
@@ -353,7 +353,7 @@ Partial Public Class StockSummaryBuilder
                                                             LineasHH = Art_Aux.Lin(1).Rows(0)
 
                                                             Decimal_Aux4 = LineasHH.Unidades
-                                                            Decimal_Aux5 = Art_Aux.yby.Uds_Escandalladas
+                                                            Decimal_Aux5 = Art_Aux.Article.Uds_Escandalladas
 
                                                             If Decimal_Aux3 <> 0 And Decimal_Aux5 <> 0 Then Decimal_Aux6 = (Decimal_Aux * Decimal_Aux2 * Decimal_Aux4) / (Decimal_Aux3 * Decimal_Aux5) Else Decimal_Aux6 = 0
 
@@ -376,7 +376,7 @@ Partial Public Class StockSummaryBuilder
                             Case MovementKind.VENTAS
                                 ' Sales of non-inventariable items produce no stats rows, so the
                                 ' stock loop below does nothing for them.
-                                If Art.yby.Es_Inventariable Then
+                                If Art.Article.Es_Inventariable Then
 
                                     i = i + 1
                                     Estadistica_DiariaRow = Estadistica_Diaria.NewDTDesgloseRow
@@ -457,7 +457,7 @@ Partial Public Class StockSummaryBuilder
                             Condicion = "Codigo = " & Estadistica_DiariaRow.CodArticulo.ToString & " AND Codigo_Almacen = " & Estadistica_DiariaRow.Almacen.ToString
                             taSA.Fill(Art_Stock_DT, "*", "Articulos_Stock", Condicion, "", False, True, "")
                             If Art_Stock_DT.Count = 0 Then
-                                Art_StockRow = ArticuloMantenimiento.yfk(Art_Stock_DT, Estadistica_DiariaRow.CodArticulo, Estadistica_DiariaRow.Almacen)
+                                Art_StockRow = ArticuloMantenimiento.NuevaLineaStock(Art_Stock_DT, Estadistica_DiariaRow.CodArticulo, Estadistica_DiariaRow.Almacen)
                             Else
                                 Art_StockRow = Art_Stock_DT.Rows(0)
                             End If
@@ -481,14 +481,14 @@ Partial Public Class StockSummaryBuilder
                                         ' lower the average. Example: 10 initial units at 50 plus
                                         ' a purchase of 10 units for 70 with 2 gift units gives
                                         ' 120 / 22 ≈ 5.45.
-                                        ImporteCompra = Art_TyC.yby.Importe_Inicial + Art_TyC.yby.Importe_Compra + Estadistica_DiariaRow.Total 'SIN COSTE DE PORTES
-                                        UdsCompra = Art_TyC.yby.Uds_Iniciales + Art_TyC.yby.Uds_Compra + Estadistica_DiariaRow.UdsTotales + Estadistica_DiariaRow.UdsRegalo
+                                        ImporteCompra = Art_TyC.Article.Importe_Inicial + Art_TyC.Article.Importe_Compra + Estadistica_DiariaRow.Total 'SIN COSTE DE PORTES
+                                        UdsCompra = Art_TyC.Article.Uds_Iniciales + Art_TyC.Article.Uds_Compra + Estadistica_DiariaRow.UdsTotales + Estadistica_DiariaRow.UdsRegalo
                                         ' When there are no units the average is set to 0 instead
                                         ' of dividing.
                                         If UdsCompra = 0 Then PMC = 0 Else PMC = ImporteCompra / UdsCompra
-                                        Art_TyC.yby.Uds_Compra = Art_TyC.yby.Uds_Compra + Estadistica_DiariaRow.UdsTotales + Estadistica_DiariaRow.UdsRegalo
-                                        Art_TyC.yby.Importe_Compra = zDecimales.FPrecioParaTotal(Art_TyC.yby.Importe_Compra + Estadistica_DiariaRow.Total)
-                                        Art_TyC.yby.PMC = zDecimales.FPrecioAlmacen(PMC)
+                                        Art_TyC.Article.Uds_Compra = Art_TyC.Article.Uds_Compra + Estadistica_DiariaRow.UdsTotales + Estadistica_DiariaRow.UdsRegalo
+                                        Art_TyC.Article.Importe_Compra = zDecimales.FPrecioParaTotal(Art_TyC.Article.Importe_Compra + Estadistica_DiariaRow.Total)
+                                        Art_TyC.Article.PMC = zDecimales.FPrecioAlmacen(PMC)
                                         If Not Art_TyC.Grabar(False, True, True, True) Then
                                             Return String.Format(Traducs.Traducs.Traduc(8724), Estadistica_DiariaRow.CodArticulo, Art_TyC.CadenaExcepcion)
                                         End If
@@ -617,29 +617,29 @@ Partial Public Class StockSummaryBuilder
                                         ' figures.
                                         Select Case Estadistica_DiariaRow.TipoSI
                                             Case 1
-                                                ImporteCompra = Art_TyC.yby.Importe_Inicial + Art_TyC.yby.Importe_Compra + Estadistica_DiariaRow.Total
-                                                UdsCompra = Art_TyC.yby.Uds_Iniciales + Art_TyC.yby.Uds_Compra + Estadistica_DiariaRow.UdsTotales
-                                                Art_TyC.yby.Importe_Inicial = zDecimales.FPrecioParaTotal(Art_TyC.yby.Importe_Inicial + Estadistica_DiariaRow.Total)
-                                                Art_TyC.yby.Uds_Iniciales = Art_TyC.yby.Uds_Iniciales + Estadistica_DiariaRow.UdsTotales
+                                                ImporteCompra = Art_TyC.Article.Importe_Inicial + Art_TyC.Article.Importe_Compra + Estadistica_DiariaRow.Total
+                                                UdsCompra = Art_TyC.Article.Uds_Iniciales + Art_TyC.Article.Uds_Compra + Estadistica_DiariaRow.UdsTotales
+                                                Art_TyC.Article.Importe_Inicial = zDecimales.FPrecioParaTotal(Art_TyC.Article.Importe_Inicial + Estadistica_DiariaRow.Total)
+                                                Art_TyC.Article.Uds_Iniciales = Art_TyC.Article.Uds_Iniciales + Estadistica_DiariaRow.UdsTotales
 
                                             Case 2
 
-                                                ImporteCompra = Art_TyC.yby.Importe_Inicial + Art_TyC.yby.Importe_Compra + Estadistica_DiariaRow.Total
-                                                UdsCompra = Art_TyC.yby.Uds_Iniciales + Art_TyC.yby.Uds_Compra + Estadistica_DiariaRow.UdsTotales
-                                                Art_TyC.yby.Importe_Inicial = zDecimales.FPrecioParaTotal(Art_TyC.yby.Importe_Inicial + Estadistica_DiariaRow.Total)
-                                                Art_TyC.yby.Uds_Iniciales = Art_TyC.yby.Uds_Iniciales + Estadistica_DiariaRow.UdsTotales
+                                                ImporteCompra = Art_TyC.Article.Importe_Inicial + Art_TyC.Article.Importe_Compra + Estadistica_DiariaRow.Total
+                                                UdsCompra = Art_TyC.Article.Uds_Iniciales + Art_TyC.Article.Uds_Compra + Estadistica_DiariaRow.UdsTotales
+                                                Art_TyC.Article.Importe_Inicial = zDecimales.FPrecioParaTotal(Art_TyC.Article.Importe_Inicial + Estadistica_DiariaRow.Total)
+                                                Art_TyC.Article.Uds_Iniciales = Art_TyC.Article.Uds_Iniciales + Estadistica_DiariaRow.UdsTotales
 
                                             Case 3
 
-                                                ImporteCompra = Art_TyC.yby.Importe_Inicial + Art_TyC.yby.Importe_Compra + Estadistica_DiariaRow.Total
-                                                UdsCompra = Art_TyC.yby.Uds_Iniciales + Art_TyC.yby.Uds_Compra + Estadistica_DiariaRow.UdsTotales
-                                                Art_TyC.yby.Importe_Inicial = zDecimales.FPrecioParaTotal(Art_TyC.yby.Importe_Inicial + Estadistica_DiariaRow.Total)
-                                                Art_TyC.yby.Uds_Iniciales = Art_TyC.yby.Uds_Iniciales + Estadistica_DiariaRow.UdsTotales
+                                                ImporteCompra = Art_TyC.Article.Importe_Inicial + Art_TyC.Article.Importe_Compra + Estadistica_DiariaRow.Total
+                                                UdsCompra = Art_TyC.Article.Uds_Iniciales + Art_TyC.Article.Uds_Compra + Estadistica_DiariaRow.UdsTotales
+                                                Art_TyC.Article.Importe_Inicial = zDecimales.FPrecioParaTotal(Art_TyC.Article.Importe_Inicial + Estadistica_DiariaRow.Total)
+                                                Art_TyC.Article.Uds_Iniciales = Art_TyC.Article.Uds_Iniciales + Estadistica_DiariaRow.UdsTotales
 
                                         End Select
 
                                         If UdsCompra = 0 Then PMC = 0 Else PMC = ImporteCompra / UdsCompra
-                                        Art_TyC.yby.PMC = zDecimales.FPrecioAlmacen(PMC)
+                                        Art_TyC.Article.PMC = zDecimales.FPrecioAlmacen(PMC)
 
                                         If Not Art_TyC.Grabar(False, True, True, True) Then
                                             Return String.Format(Traducs.Traducs.Traduc(8725), Estadistica_DiariaRow.CodArticulo, Art_TyC.CadenaExcepcion)

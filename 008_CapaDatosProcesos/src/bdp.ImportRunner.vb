@@ -318,12 +318,12 @@ Partial Public Class ImportRunner
                                             Exit For
                                         Next
                                         If vEquivalenciaFamilia > 0 Then
-                                            vArticle.Cabecera.CodFamilia = vEquivalenciaFamilia
+                                            vArticle.Article.CodFamilia = vEquivalenciaFamilia
                                         Else
-                                            vArticle.Cabecera.CodFamilia = vFamilia
+                                            vArticle.Article.CodFamilia = vFamilia
                                         End If
-                                        vArticle.Cabecera.CodSubfamilia = vSubFamilia
-                                        vArticle.Cabecera.Cod_Depto_Venta = vDepartamento
+                                        vArticle.Article.CodSubfamilia = vSubFamilia
+                                        vArticle.Article.Cod_Depto_Venta = vDepartamento
 
                                         Dim vDescri As String = vComponents(3).Trim
                                         ' The description is cut to 40 characters. A 52-character
@@ -331,7 +331,7 @@ Partial Public Class ImportRunner
                                         If vDescri.Length > 40 Then
                                             vDescri = vDescri.Substring(0, 40)
                                         End If
-                                        vArticle.Cabecera.Descripcion = vDescri
+                                        vArticle.Article.Descripcion = vDescri
                                         ' Field 1 letter to VAT: A is super-reduced, M is reduced,
                                         ' B is general.
                                         If vComponents(1) = "A" Then
@@ -343,8 +343,8 @@ Partial Public Class ImportRunner
                                         If vComponents(1) = "B" Then
                                             vCodigoIvaArticulo = vCodigoIvaGeneral
                                         End If
-                                        vArticle.Cabecera.Cod_IVA_Compra = vCodigoIvaArticulo
-                                        vArticle.Cabecera.Codigo_IVA_Venta = vCodigoIvaArticulo
+                                        vArticle.Article.Cod_IVA_Compra = vCodigoIvaArticulo
+                                        vArticle.Article.Codigo_IVA_Venta = vCodigoIvaArticulo
 
                                         ' With no price from the first pass the article is left
                                         ' unchanged. Continue For moves to the next line of the
@@ -359,16 +359,16 @@ Partial Public Class ImportRunner
                                             Continue For
                                         End If
                                         ' All five sale prices get the same value.
-                                        vArticle.Cabecera.PVP1 = vPreu
-                                        vArticle.Cabecera.PVP2 = vPreu
-                                        vArticle.Cabecera.PVP3 = vPreu
-                                        vArticle.Cabecera.PVP4 = vPreu
-                                        vArticle.Cabecera.PVP5 = vPreu
-                                        vArticle.Cabecera.Es_Inventariable = True
+                                        vArticle.Article.PVP1 = vPreu
+                                        vArticle.Article.PVP2 = vPreu
+                                        vArticle.Article.PVP3 = vPreu
+                                        vArticle.Article.PVP4 = vPreu
+                                        vArticle.Article.PVP5 = vPreu
+                                        vArticle.Article.Es_Inventariable = True
 
-                                        vArticle.Cabecera.Descripcion_Ticket = vComponents(44)
-                                        vArticle.Cabecera.Descripcion_Display = vComponents(44)
-                                        vArticle.Cabecera.Descripcion_Cocina = vComponents(44)
+                                        vArticle.Article.Descripcion_Ticket = vComponents(44)
+                                        vArticle.Article.Descripcion_Display = vComponents(44)
+                                        vArticle.Article.Descripcion_Cocina = vComponents(44)
 
                                         vArticle.RellenaNulosCabecera()
                                         Dim vMiss As String = vArticle.ListaErroresValidacion
@@ -417,18 +417,18 @@ Partial Public Class ImportRunner
                                         Exit For
                                     Next
                                     If vEquivalenciaFamilia > 0 Then
-                                        vArticle.Cabecera.CodFamilia = vEquivalenciaFamilia
+                                        vArticle.Article.CodFamilia = vEquivalenciaFamilia
                                     Else
-                                        vArticle.Cabecera.CodFamilia = vFamilia
+                                        vArticle.Article.CodFamilia = vFamilia
                                     End If
-                                    vArticle.Cabecera.CodSubfamilia = vSubFamilia
-                                    vArticle.Cabecera.Cod_Depto_Venta = vDepartamento
+                                    vArticle.Article.CodSubfamilia = vSubFamilia
+                                    vArticle.Article.Cod_Depto_Venta = vDepartamento
 
                                     Dim vDesc As String = vComponents(3).Trim
                                     If vDesc.Length > 40 Then
                                         vDesc = vDesc.Substring(0, 40)
                                     End If
-                                    vArticle.Cabecera.Descripcion = vDesc
+                                    vArticle.Article.Descripcion = vDesc
                                     If vComponents(1) = "A" Then
                                         vCodigoIvaArticulo = vCodigoIvaSuperReducido
                                     End If
@@ -438,19 +438,19 @@ Partial Public Class ImportRunner
                                     If vComponents(1) = "B" Then
                                         vCodigoIvaArticulo = vCodigoIvaGeneral
                                     End If
-                                    vArticle.Cabecera.Cod_IVA_Compra = vCodigoIvaArticulo
-                                    vArticle.Cabecera.Codigo_IVA_Venta = vCodigoIvaArticulo
+                                    vArticle.Article.Cod_IVA_Compra = vCodigoIvaArticulo
+                                    vArticle.Article.Codigo_IVA_Venta = vCodigoIvaArticulo
 
-                                    vArticle.Cabecera.PVP1 = vPreu
-                                    vArticle.Cabecera.PVP2 = vPreu
-                                    vArticle.Cabecera.PVP3 = vPreu
-                                    vArticle.Cabecera.PVP4 = vPreu
-                                    vArticle.Cabecera.PVP5 = vPreu
-                                    vArticle.Cabecera.Es_Inventariable = True
+                                    vArticle.Article.PVP1 = vPreu
+                                    vArticle.Article.PVP2 = vPreu
+                                    vArticle.Article.PVP3 = vPreu
+                                    vArticle.Article.PVP4 = vPreu
+                                    vArticle.Article.PVP5 = vPreu
+                                    vArticle.Article.Es_Inventariable = True
 
-                                    vArticle.Cabecera.Descripcion_Ticket = vComponents(44)
-                                    vArticle.Cabecera.Descripcion_Display = vComponents(44)
-                                    vArticle.Cabecera.Descripcion_Cocina = vComponents(44)
+                                    vArticle.Article.Descripcion_Ticket = vComponents(44)
+                                    vArticle.Article.Descripcion_Display = vComponents(44)
+                                    vArticle.Article.Descripcion_Cocina = vComponents(44)
 
                                     vArticle.RellenaNulosCabecera()
                                     Dim vMiss As String = vArticle.ListaErroresValidacion
@@ -886,14 +886,14 @@ Partial Public Class ImportRunner
                                     Continue For
                                 End If
 
-                                If vArticulo.Cabecera.Es_Inventariable = False Then
+                                If vArticulo.Article.Es_Inventariable = False Then
                                     If vRapport Then
                                         vErrores &= String.Format("EL ARTÍCULO {0} NO ES INVENTARIABLE >>> {1}", vCodigoArticulo, vCvsBufer) & vbCrLf
                                     End If
                                     Continue For
                                 End If
 
-                                vDesArt = vArticulo.Cabecera.Descripcion
+                                vDesArt = vArticulo.Article.Descripcion
 
                                 If zDecimales.TryParseRenverel(vComponents(8), vUnidades) = False Then
                                     If vRapport Then

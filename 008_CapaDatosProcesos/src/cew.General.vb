@@ -159,84 +159,84 @@ Partial Public Class ArticleImporter
 
             Art.Nuevo(DrFats.CampoCodigo(1))
 
-            Art.Art.Descripcion = DrFats.CampoString(2)
+            Art.Article.Descripcion = DrFats.CampoString(2)
 
             'Esto corrige el codigo de familia y subfamilia creados en el paso de datos. Pasaba a veces
             'Que el articulo tenia un codigo 0 (antes null) que impedia el funcionamiento. Corregirlo en origen
             'Para dejarlo en 99
-            If Art.Art.Descripcion = "" Then Art.Art.Descripcion = "Descripción Genérica"
+            If Art.Article.Descripcion = "" Then Art.Article.Descripcion = "Descripción Genérica"
 
-            Art.Art.CodFamilia = DrFats.CampoCodigo(3)
+            Art.Article.CodFamilia = DrFats.CampoCodigo(3)
 
-            Art.Art.CodSubfamilia = DrFats.CampoCodigo(4)
+            Art.Article.CodSubfamilia = DrFats.CampoCodigo(4)
 
-            Art.Art.Es_Inventariable = DrFats.CampoLogico(24)
+            Art.Article.Es_Inventariable = DrFats.CampoLogico(24)
 
-            Art.Art.Cod_IVA_Compra = DrFats.CampoCodigo(19)
+            Art.Article.Cod_IVA_Compra = DrFats.CampoCodigo(19)
 
             ' Stock and cost counters start at zero; this import carries no quantities or costs.
-            Art.Art.Uds_Iniciales = 0
+            Art.Article.Uds_Iniciales = 0
 
-            Art.Art.Importe_Inicial = 0
+            Art.Article.Importe_Inicial = 0
 
-            Art.Art.Uds_Compra = 0
+            Art.Article.Uds_Compra = 0
 
-            Art.Art.Importe_Compra = 0
+            Art.Article.Importe_Compra = 0
 
-            Art.Art.PMC = 0
+            Art.Article.PMC = 0
 
-            Art.Art.UPC = 0
+            Art.Article.UPC = 0
 
-            Art.Art.Proveedor_Por_Defecto = 0
+            Art.Article.Proveedor_Por_Defecto = 0
 
-            Art.Art.Tipo_Envase_Unidad = ""
+            Art.Article.Tipo_Envase_Unidad = ""
 
-            Art.Art.Uds_Por_Caja = DrFats.CampoDecimal(35)
+            Art.Article.Uds_Por_Caja = DrFats.CampoDecimal(35)
 
-            Art.Art.Precio_Por_Caja = 0
+            Art.Article.Precio_Por_Caja = 0
 
-            Art.Art.Emitir_Etiqueta = DrFats.CampoLogico(37)
-            Art.Art.Descrip_Etiqueta_1 = DrFats.CampoString(123)
+            Art.Article.Emitir_Etiqueta = DrFats.CampoLogico(37)
+            Art.Article.Descrip_Etiqueta_1 = DrFats.CampoString(123)
 
-            Art.Art.Proporcion_Ud_Superior = 1
+            Art.Article.Proporcion_Ud_Superior = 1
 
-            Art.Art.Precio_Venta_Ud_Superior = 0
+            Art.Article.Precio_Venta_Ud_Superior = 0
 
-            Art.Art.Es_Escandallado = DrFats.CampoLogico(8)
+            Art.Article.Es_Escandallado = DrFats.CampoLogico(8)
 
             ' The first pass always saves type 1; only the second pass sets 2 or 3 from the recipe
             ' lines.
-            Art.Art.Tipo_Escandallo = 1
+            Art.Article.Tipo_Escandallo = 1
 
             'No dar valor a unidades escandalladas, se pierden, debemos hacer grabar 1 por cada linea de escandallo, para saber que esta escandallado
             'y luego sobreescribrir los valores. Comprobar que los valores no se corrompan respecto al campo tipo de código, escandallable o propio
-            Art.Art.Uds_Escandalladas = DrFats.CampoDecimal(9)
-            Art.Art.Total_Escandallo_A_PMC = DrFats.CampoDecimal(10)
-            Art.Art.Total_Escandallo_A_UPC = DrFats.CampoDecimal(11)
+            Art.Article.Uds_Escandalladas = DrFats.CampoDecimal(9)
+            Art.Article.Total_Escandallo_A_PMC = DrFats.CampoDecimal(10)
+            Art.Article.Total_Escandallo_A_UPC = DrFats.CampoDecimal(11)
 
-            Art.Art.Cambiar_PVP_Entrar_AlbaC = False
+            Art.Article.Cambiar_PVP_Entrar_AlbaC = False
 
-            Art.Art.Por_Increm_Precio_1 = 0
+            Art.Article.Por_Increm_Precio_1 = 0
 
-            Art.Art.Por_Increm_Precio_2 = 0
+            Art.Article.Por_Increm_Precio_2 = 0
 
-            Art.Art.Por_Increm_Precio_3 = 0
+            Art.Article.Por_Increm_Precio_3 = 0
 
-            Art.Art.Por_Increm_Precio_4 = 0
+            Art.Article.Por_Increm_Precio_4 = 0
 
-            Art.Art.Por_Increm_Precio_5 = 0
+            Art.Article.Por_Increm_Precio_5 = 0
 
-            Art.Art.Tipo_Redondeo = 1
+            Art.Article.Tipo_Redondeo = 1
 
-            Art.Art.Multiplo_Redondeo = 0
+            Art.Article.Multiplo_Redondeo = 0
 
-            Art.Art.No_Dto_Compra_Calculo_Coste = False
+            Art.Article.No_Dto_Compra_Calculo_Coste = False
 
-            Art.Art.Cambiar_Precio_Si_Result_Mayor_Actual = False
+            Art.Article.Cambiar_Precio_Si_Result_Mayor_Actual = False
 
-            Art.Art.Es_Coeficientes = False
+            Art.Article.Es_Coeficientes = False
 
-            Art.Art.Cod_Depto_Venta = DrFats.CampoCodigo(40)
+            Art.Article.Cod_Depto_Venta = DrFats.CampoCodigo(40)
 
             ' GetName throws on a path with invalid characters, and then the graphic path is left
             ' empty. An empty name stays empty instead of becoming the bare prefix. For example,
@@ -249,319 +249,319 @@ Partial Public Class ArticleImporter
             Catch ex As Exception
                 NombreArchivo = ""
             End Try
-            Art.Art.Ruta_Grafico = NombreArchivo
+            Art.Article.Ruta_Grafico = NombreArchivo
 
-            Art.Art.Descripcion_Abreviada = DrFats.CampoString(42)
+            Art.Article.Descripcion_Abreviada = DrFats.CampoString(42)
 
-            Art.Art.Descripcion_Ticket = DrFats.CampoString(43)
+            Art.Article.Descripcion_Ticket = DrFats.CampoString(43)
 
-            Art.Art.Descripcion_Display = DrFats.CampoString(44)
+            Art.Article.Descripcion_Display = DrFats.CampoString(44)
 
-            Art.Art.Descripcion_Graf_Lin_1 = DrFats.CampoString(45)
+            Art.Article.Descripcion_Graf_Lin_1 = DrFats.CampoString(45)
 
-            Art.Art.Descripcion_Graf_Lin_2 = DrFats.CampoString(46)
+            Art.Article.Descripcion_Graf_Lin_2 = DrFats.CampoString(46)
 
             ' RGB puts red in the low byte, so green 170 gives 43520 (170*256) and white gives
             ' 16777215. Every article gets these same colours.
-            Art.Art.Color_Fondo = RGB(0, 170, 0)
+            Art.Article.Color_Fondo = RGB(0, 170, 0)
 
-            Art.Art.Color_Letra = RGB(255, 255, 255)
+            Art.Article.Color_Letra = RGB(255, 255, 255)
 
-            Art.Art.Codigo_IVA_Venta = DrFats.CampoCodigo(67)
+            Art.Article.Codigo_IVA_Venta = DrFats.CampoCodigo(67)
 
-            Art.Art.Impresora_Aux = DrFats.CampoDecimal(130).ToString
+            Art.Article.Impresora_Aux = DrFats.CampoDecimal(130).ToString
 
-            Art.Art.Es_Vendible = DrFats.CampoLogico(70)
+            Art.Article.Es_Vendible = DrFats.CampoLogico(70)
 
-            Art.Art.Es_Descripcion_Libre = DrFats.CampoLogico(131)
+            Art.Article.Es_Descripcion_Libre = DrFats.CampoLogico(131)
 
-            Art.Art.Es_Confirmacion_Precio = False
+            Art.Article.Es_Confirmacion_Precio = False
 
-            Art.Art.Es_Peso = DrFats.CampoLogico(69)
+            Art.Article.Es_Peso = DrFats.CampoLogico(69)
 
-            Art.Art.Es_Comisionable = DrFats.CampoLogico(71)
+            Art.Article.Es_Comisionable = DrFats.CampoLogico(71)
 
-            Art.Art.Es_Articulo_Dos_Por_Uno = DrFats.CampoLogico(80)
+            Art.Article.Es_Articulo_Dos_Por_Uno = DrFats.CampoLogico(80)
 
-            Art.Art.Es_No_Imprimir_Ticket_Si_Cero = False
+            Art.Article.Es_No_Imprimir_Ticket_Si_Cero = False
 
-            Art.Art.Es_No_Avisar_Si_Precio_O_Uds_Cero = False
+            Art.Article.Es_No_Avisar_Si_Precio_O_Uds_Cero = False
 
-            Art.Art.Es_Avisar_Modific_Precio_Peso = False
+            Art.Article.Es_Avisar_Modific_Precio_Peso = False
 
-            Art.Art.Articulo_TyC = DrFats.CampoLogico(38)
+            Art.Article.Articulo_TyC = DrFats.CampoLogico(38)
 
             ' Season "1" becomes "BDP1", and any other text is kept as read. TyC articles left
             ' with no season get "99" below.
             If DrFats.CampoString(39, 4) = "1" Then
-                Art.Art.Temporada = "BDP" & DrFats.CampoString(39, 4)
+                Art.Article.Temporada = "BDP" & DrFats.CampoString(39, 4)
             Else
-                Art.Art.Temporada = DrFats.CampoString(39, 4)
+                Art.Article.Temporada = DrFats.CampoString(39, 4)
             End If
 
-            If Art.Art.Articulo_TyC AndAlso Art.Art.Temporada = "" Then
-                Art.Art.Temporada = "99"
+            If Art.Article.Articulo_TyC AndAlso Art.Article.Temporada = "" Then
+                Art.Article.Temporada = "99"
             End If
 
             'Decíamos y hemos establecido que si al artículo se le añade una T en la definicion de temporada
             'esto significaba que no queria que se aplicara el precio de los artículos TYC.
             'Se establece un check en artículos para ser compatibles con esto
-            Art.Art.Aplicar_Precio_PorTyc = Not DrFats.CampoLogico(119) And Art.Art.Articulo_TyC
+            Art.Article.Aplicar_Precio_PorTyc = Not DrFats.CampoLogico(119) And Art.Article.Articulo_TyC
 
-            Art.Art.Precio_Rebajas_1 = 0
+            Art.Article.Precio_Rebajas_1 = 0
 
-            Art.Art.Precio_Rebajas_2 = 0
+            Art.Article.Precio_Rebajas_2 = 0
 
-            Art.Art.Precio_Rebajas_3 = 0
+            Art.Article.Precio_Rebajas_3 = 0
 
-            Art.Art.Sumar_Restar_AlFinal = 0
+            Art.Article.Sumar_Restar_AlFinal = 0
 
-            Art.Art.Modelo = ""
+            Art.Article.Modelo = ""
 
-            Art.Art.PVP1 = DrFats.CampoDecimal(47)
+            Art.Article.PVP1 = DrFats.CampoDecimal(47)
 
-            Art.Art.PVP2 = DrFats.CampoDecimal(48)
+            Art.Article.PVP2 = DrFats.CampoDecimal(48)
 
-            Art.Art.PVP3 = DrFats.CampoDecimal(49)
+            Art.Article.PVP3 = DrFats.CampoDecimal(49)
 
-            Art.Art.PVP4 = DrFats.CampoDecimal(50)
+            Art.Article.PVP4 = DrFats.CampoDecimal(50)
 
-            Art.Art.PVP5 = DrFats.CampoDecimal(51)
+            Art.Article.PVP5 = DrFats.CampoDecimal(51)
 
-            Art.Art.Dto1 = DrFats.CampoDecimal(52)
+            Art.Article.Dto1 = DrFats.CampoDecimal(52)
 
-            Art.Art.Dto2 = DrFats.CampoDecimal(53)
+            Art.Article.Dto2 = DrFats.CampoDecimal(53)
 
-            Art.Art.Dto3 = DrFats.CampoDecimal(54)
+            Art.Article.Dto3 = DrFats.CampoDecimal(54)
 
-            Art.Art.Dto4 = DrFats.CampoDecimal(55)
+            Art.Article.Dto4 = DrFats.CampoDecimal(55)
 
-            Art.Art.Dto5 = DrFats.CampoDecimal(56)
+            Art.Article.Dto5 = DrFats.CampoDecimal(56)
 
-            Art.Art.AplicarDtosDelArticuloEn_Combinados = False
+            Art.Article.AplicarDtosDelArticuloEn_Combinados = False
 
-            Art.Art.AplicarDtosDelArticuloEn_Proporciones = False
+            Art.Article.AplicarDtosDelArticuloEn_Proporciones = False
 
-            Art.Art.AplicarDtosDelArticuloEn_Tyc = False
+            Art.Article.AplicarDtosDelArticuloEn_Tyc = False
 
-            Art.Art.Por_Comision1 = DrFats.CampoDecimal(72)
+            Art.Article.Por_Comision1 = DrFats.CampoDecimal(72)
 
-            Art.Art.Por_Comision2 = DrFats.CampoDecimal(73)
+            Art.Article.Por_Comision2 = DrFats.CampoDecimal(73)
 
-            Art.Art.Por_Comision3 = DrFats.CampoDecimal(74)
+            Art.Article.Por_Comision3 = DrFats.CampoDecimal(74)
 
-            Art.Art.Por_Comision4 = DrFats.CampoDecimal(75)
+            Art.Article.Por_Comision4 = DrFats.CampoDecimal(75)
 
-            Art.Art.Por_Comision5 = DrFats.CampoDecimal(76)
+            Art.Article.Por_Comision5 = DrFats.CampoDecimal(76)
 
-            Art.Art.Descripcion_Proporcion_1 = ""
+            Art.Article.Descripcion_Proporcion_1 = ""
 
-            Art.Art.Es_Activar_Proporcion_2 = DrFats.CampoLogico(82)
+            Art.Article.Es_Activar_Proporcion_2 = DrFats.CampoLogico(82)
 
-            Art.Art.Es_Activar_Proporcion_3 = DrFats.CampoLogico(90)
+            Art.Article.Es_Activar_Proporcion_3 = DrFats.CampoLogico(90)
 
-            Art.Art.Es_Activar_Proporcion_4 = False
+            Art.Article.Es_Activar_Proporcion_4 = False
 
-            Art.Art.Es_Activar_Proporcion_5 = False
+            Art.Article.Es_Activar_Proporcion_5 = False
 
-            Art.Art.Es_Activar_Proporcion_6 = False
+            Art.Article.Es_Activar_Proporcion_6 = False
 
-            Art.Art.Es_Activar_Proporcion_7 = False
+            Art.Article.Es_Activar_Proporcion_7 = False
 
-            Art.Art.Es_Activar_Proporcion_8 = False
+            Art.Article.Es_Activar_Proporcion_8 = False
 
-            Art.Art.Es_Activar_Proporcion_9 = False
+            Art.Article.Es_Activar_Proporcion_9 = False
 
-            Art.Art.Cantidad_Descontar_Proporcion_2 = DrFats.CampoDecimal(89)
+            Art.Article.Cantidad_Descontar_Proporcion_2 = DrFats.CampoDecimal(89)
 
-            Art.Art.Cantidad_Descontar_Proporcion_3 = DrFats.CampoDecimal(97)
+            Art.Article.Cantidad_Descontar_Proporcion_3 = DrFats.CampoDecimal(97)
 
-            Art.Art.Cantidad_Descontar_Proporcion_4 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_4 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_5 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_5 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_6 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_6 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_7 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_7 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_8 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_8 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_9 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_9 = 0
 
-            Art.Art.Descripcion_Proporcion_2 = DrFats.CampoString(83)
+            Art.Article.Descripcion_Proporcion_2 = DrFats.CampoString(83)
 
-            Art.Art.Descripcion_Proporcion_3 = DrFats.CampoString(91)
+            Art.Article.Descripcion_Proporcion_3 = DrFats.CampoString(91)
 
-            Art.Art.Descripcion_Proporcion_4 = ""
+            Art.Article.Descripcion_Proporcion_4 = ""
 
-            Art.Art.Descripcion_Proporcion_5 = ""
+            Art.Article.Descripcion_Proporcion_5 = ""
 
-            Art.Art.Descripcion_Proporcion_6 = ""
+            Art.Article.Descripcion_Proporcion_6 = ""
 
-            Art.Art.Descripcion_Proporcion_7 = ""
+            Art.Article.Descripcion_Proporcion_7 = ""
 
-            Art.Art.Descripcion_Proporcion_8 = ""
+            Art.Article.Descripcion_Proporcion_8 = ""
 
-            Art.Art.Descripcion_Proporcion_9 = ""
+            Art.Article.Descripcion_Proporcion_9 = ""
 
-            Art.Art.PVP1_Proporcion_2 = DrFats.CampoDecimal(84)
+            Art.Article.PVP1_Proporcion_2 = DrFats.CampoDecimal(84)
 
-            Art.Art.PVP1_Proporcion_3 = DrFats.CampoDecimal(92)
+            Art.Article.PVP1_Proporcion_3 = DrFats.CampoDecimal(92)
 
-            Art.Art.PVP1_Proporcion_4 = 0
+            Art.Article.PVP1_Proporcion_4 = 0
 
-            Art.Art.PVP1_Proporcion_5 = 0
+            Art.Article.PVP1_Proporcion_5 = 0
 
-            Art.Art.PVP1_Proporcion_6 = 0
+            Art.Article.PVP1_Proporcion_6 = 0
 
-            Art.Art.PVP1_Proporcion_7 = 0
+            Art.Article.PVP1_Proporcion_7 = 0
 
-            Art.Art.PVP1_Proporcion_8 = 0
+            Art.Article.PVP1_Proporcion_8 = 0
 
-            Art.Art.PVP1_Proporcion_9 = 0
+            Art.Article.PVP1_Proporcion_9 = 0
 
-            Art.Art.PVP2_Proporcion_2 = DrFats.CampoDecimal(85)
+            Art.Article.PVP2_Proporcion_2 = DrFats.CampoDecimal(85)
 
-            Art.Art.PVP2_Proporcion_3 = DrFats.CampoDecimal(93)
+            Art.Article.PVP2_Proporcion_3 = DrFats.CampoDecimal(93)
 
-            Art.Art.PVP2_Proporcion_4 = 0
+            Art.Article.PVP2_Proporcion_4 = 0
 
-            Art.Art.PVP2_Proporcion_5 = 0
+            Art.Article.PVP2_Proporcion_5 = 0
 
-            Art.Art.PVP2_Proporcion_6 = 0
+            Art.Article.PVP2_Proporcion_6 = 0
 
-            Art.Art.PVP2_Proporcion_7 = 0
+            Art.Article.PVP2_Proporcion_7 = 0
 
-            Art.Art.PVP2_Proporcion_8 = 0
+            Art.Article.PVP2_Proporcion_8 = 0
 
-            Art.Art.PVP2_Proporcion_9 = 0
+            Art.Article.PVP2_Proporcion_9 = 0
 
-            Art.Art.PVP3_Proporcion_2 = DrFats.CampoDecimal(86)
+            Art.Article.PVP3_Proporcion_2 = DrFats.CampoDecimal(86)
 
-            Art.Art.PVP3_Proporcion_3 = DrFats.CampoDecimal(94)
+            Art.Article.PVP3_Proporcion_3 = DrFats.CampoDecimal(94)
 
-            Art.Art.PVP3_Proporcion_4 = 0
+            Art.Article.PVP3_Proporcion_4 = 0
 
-            Art.Art.PVP3_Proporcion_5 = 0
+            Art.Article.PVP3_Proporcion_5 = 0
 
-            Art.Art.PVP3_Proporcion_6 = 0
+            Art.Article.PVP3_Proporcion_6 = 0
 
-            Art.Art.PVP3_Proporcion_7 = 0
+            Art.Article.PVP3_Proporcion_7 = 0
 
-            Art.Art.PVP3_Proporcion_8 = 0
+            Art.Article.PVP3_Proporcion_8 = 0
 
-            Art.Art.PVP3_Proporcion_9 = 0
+            Art.Article.PVP3_Proporcion_9 = 0
 
-            Art.Art.PVP4_Proporcion_2 = DrFats.CampoDecimal(87)
+            Art.Article.PVP4_Proporcion_2 = DrFats.CampoDecimal(87)
 
-            Art.Art.PVP4_Proporcion_3 = DrFats.CampoDecimal(95)
+            Art.Article.PVP4_Proporcion_3 = DrFats.CampoDecimal(95)
 
-            Art.Art.PVP4_Proporcion_4 = 0
+            Art.Article.PVP4_Proporcion_4 = 0
 
-            Art.Art.PVP4_Proporcion_5 = 0
+            Art.Article.PVP4_Proporcion_5 = 0
 
-            Art.Art.PVP4_Proporcion_6 = 0
+            Art.Article.PVP4_Proporcion_6 = 0
 
-            Art.Art.PVP4_Proporcion_7 = 0
+            Art.Article.PVP4_Proporcion_7 = 0
 
-            Art.Art.PVP4_Proporcion_8 = 0
+            Art.Article.PVP4_Proporcion_8 = 0
 
-            Art.Art.PVP4_Proporcion_9 = 0
+            Art.Article.PVP4_Proporcion_9 = 0
 
-            Art.Art.PVP5_Proporcion_2 = DrFats.CampoDecimal(88)
+            Art.Article.PVP5_Proporcion_2 = DrFats.CampoDecimal(88)
 
-            Art.Art.PVP5_Proporcion_3 = DrFats.CampoDecimal(96)
+            Art.Article.PVP5_Proporcion_3 = DrFats.CampoDecimal(96)
 
-            Art.Art.PVP5_Proporcion_4 = 0
+            Art.Article.PVP5_Proporcion_4 = 0
 
-            Art.Art.PVP5_Proporcion_5 = 0
+            Art.Article.PVP5_Proporcion_5 = 0
 
-            Art.Art.PVP5_Proporcion_6 = 0
+            Art.Article.PVP5_Proporcion_6 = 0
 
-            Art.Art.PVP5_Proporcion_7 = 0
+            Art.Article.PVP5_Proporcion_7 = 0
 
-            Art.Art.PVP5_Proporcion_8 = 0
+            Art.Article.PVP5_Proporcion_8 = 0
 
-            Art.Art.PVP5_Proporcion_9 = 0
+            Art.Article.PVP5_Proporcion_9 = 0
 
             ' Profile 1 only when UsaPerfilComentarios is on; otherwise 0.
             If AppConfiguration.UsaPerfilComentarios() Then
-                Art.Art.Codigo_Perfil_Comentario = 1
+                Art.Article.Codigo_Perfil_Comentario = 1
             Else
-                Art.Art.Codigo_Perfil_Comentario = 0
+                Art.Article.Codigo_Perfil_Comentario = 0
             End If
 
-            Art.Art.PerfilComentarios_Jalsavelnda = 0
+            Art.Article.PerfilComentarios_Jalsavelnda = 0
 
-            Art.Art.Articulo_Con_Alergias = False
+            Art.Article.Articulo_Con_Alergias = False
 
-            Art.Art.Descripcion_Ampliada = ""
+            Art.Article.Descripcion_Ampliada = ""
 
-            Art.Art.Descripcion_Adicional = ""
+            Art.Article.Descripcion_Adicional = ""
 
-            Art.Art.PerfilComentarios_SyleNex = 0
+            Art.Article.PerfilComentarios_SyleNex = 0
 
-            Art.Art.RutaGrafico_SyleNex = ""
+            Art.Article.RutaGrafico_SyleNex = ""
 
-            Art.Art.Es_Combinable = DrFats.CampoLogico(68)
+            Art.Article.Es_Combinable = DrFats.CampoLogico(68)
 
-            Art.Art.Precio_Base_Combinado_1 = DrFats.CampoDecimal(57)
+            Art.Article.Precio_Base_Combinado_1 = DrFats.CampoDecimal(57)
 
-            Art.Art.Precio_Base_Combinado_2 = DrFats.CampoDecimal(58)
+            Art.Article.Precio_Base_Combinado_2 = DrFats.CampoDecimal(58)
 
-            Art.Art.Precio_Base_Combinado_3 = DrFats.CampoDecimal(59)
+            Art.Article.Precio_Base_Combinado_3 = DrFats.CampoDecimal(59)
 
-            Art.Art.Precio_Base_Combinado_4 = DrFats.CampoDecimal(60)
+            Art.Article.Precio_Base_Combinado_4 = DrFats.CampoDecimal(60)
 
-            Art.Art.Precio_Base_Combinado_5 = DrFats.CampoDecimal(61)
+            Art.Article.Precio_Base_Combinado_5 = DrFats.CampoDecimal(61)
 
-            Art.Art.Precio_Aux_Combinado_1 = DrFats.CampoDecimal(62)
+            Art.Article.Precio_Aux_Combinado_1 = DrFats.CampoDecimal(62)
 
-            Art.Art.Precio_Aux_Combinado_2 = DrFats.CampoDecimal(63)
+            Art.Article.Precio_Aux_Combinado_2 = DrFats.CampoDecimal(63)
 
-            Art.Art.Precio_Aux_Combinado_3 = DrFats.CampoDecimal(64)
+            Art.Article.Precio_Aux_Combinado_3 = DrFats.CampoDecimal(64)
 
-            Art.Art.Precio_Aux_Combinado_4 = DrFats.CampoDecimal(65)
+            Art.Article.Precio_Aux_Combinado_4 = DrFats.CampoDecimal(65)
 
-            Art.Art.Precio_Aux_Combinado_5 = DrFats.CampoDecimal(66)
+            Art.Article.Precio_Aux_Combinado_5 = DrFats.CampoDecimal(66)
 
-            Art.Art.Es_Activar_Siempre_Combinado = False
+            Art.Article.Es_Activar_Siempre_Combinado = False
 
-            Art.Art.Obligatoriedad_Combinado = 3
+            Art.Article.Obligatoriedad_Combinado = 3
 
-            Art.Art.Tipo_Asociacion_Combinado = DrFats.CampoDecimal(121)
+            Art.Article.Tipo_Asociacion_Combinado = DrFats.CampoDecimal(121)
 
-            Art.Art.Codigo_Depto_Asoc_Combinado = DrFats.CampoCodigo(120)
+            Art.Article.Codigo_Depto_Asoc_Combinado = DrFats.CampoCodigo(120)
 
             'Campos añadidos recientemente de puntos VellaLio
-            Art.Art.Es_Articulo_Con_Puntos = DrFats.CampoLogico(124)
-            Art.Art.Puntos_Extra = DrFats.CampoDecimal(125)
-            Art.Art.Puntos_Por_Cada_X_Importe = 0
-            Art.Art.Puntos_Regalar_Y_Puntos = 0
+            Art.Article.Es_Articulo_Con_Puntos = DrFats.CampoLogico(124)
+            Art.Article.Puntos_Extra = DrFats.CampoDecimal(125)
+            Art.Article.Puntos_Por_Cada_X_Importe = 0
+            Art.Article.Puntos_Regalar_Y_Puntos = 0
 
             'Sólo FATS
-            Art.Art.Es_Articulo_Regalo = DrFats.CampoLogico(126)
-            Art.Art.Puntos_Necesarios_Articulo_Regalo = DrFats.CampoDecimal(127)
+            Art.Article.Es_Articulo_Regalo = DrFats.CampoLogico(126)
+            Art.Article.Puntos_Necesarios_Articulo_Regalo = DrFats.CampoDecimal(127)
 
-            Art.Art.Es_Modificado_Etiquetas = DrFats.CampoLogico(81)
+            Art.Article.Es_Modificado_Etiquetas = DrFats.CampoLogico(81)
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_1 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_1 = False
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_2 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_2 = False
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_3 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_3 = False
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_4 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_4 = False
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_5 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_5 = False
 
-            Art.Art.ActivarComentAuto = False
+            Art.Article.ActivarComentAuto = False
 
-            Art.Art.Precio_Modificable = DrFats.CampoLogico(134)
+            Art.Article.Precio_Modificable = DrFats.CampoLogico(134)
 
-            Art.Art.Articulo_Inactivo = False
+            Art.Article.Articulo_Inactivo = False
 
-            Art.Art.FechaUltimaModificacion = zSQL.FechaMinima()
+            Art.Article.FechaUltimaModificacion = zSQL.FechaMinima()
 
             ' Linea also counts rows rejected for errors, so the numbers of the lines kept can
             ' skip values. Numero is always 1.
@@ -650,25 +650,25 @@ Partial Public Class ArticleImporter
                     Filas += 1
 
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 1
                     drTarifa.Linea = Filas
 
                     If Es_Tarifa_1_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP1
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP1
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP1
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP1
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(52)
                     drTarifa.Dto2 = 0
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 1 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
@@ -680,26 +680,26 @@ Partial Public Class ArticleImporter
                     Filas += 1
 
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 2
                     drTarifa.Linea = Filas
 
                     If Es_Tarifa_2_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP2
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP2
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP2
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP2
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(53)
                     drTarifa.Dto2 = 0
 
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 2 del artículo " & DrFats.CampoCodigo(1), 1)
@@ -712,26 +712,26 @@ Partial Public Class ArticleImporter
                     Filas += 1
 
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 3
                     drTarifa.Linea = Filas
 
                     If Es_Tarifa_3_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP3
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP3
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP3
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP3
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(54)
                     drTarifa.Dto2 = 0
 
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 3 del artículo " & DrFats.CampoCodigo(1), 1)
@@ -744,26 +744,26 @@ Partial Public Class ArticleImporter
                 If Es_Tarifa_4_Con_Iva Then
                     Filas += 1
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 4
                     drTarifa.Linea = Filas
 
                     If Es_Tarifa_4_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP4
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP4
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP4
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP4
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(55)
                     drTarifa.Dto2 = 0
 
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 4 del artículo " & DrFats.CampoCodigo(1), 1)
@@ -777,27 +777,27 @@ Partial Public Class ArticleImporter
                     Filas += 1
 
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 5
                     drTarifa.Linea = Filas
 
 
                     If Es_Tarifa_5_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP5
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP5
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP5
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP5
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(56)
                     drTarifa.Dto2 = 0
 
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 5 del artículo " & DrFats.CampoCodigo(1), 1)
@@ -810,11 +810,11 @@ Partial Public Class ArticleImporter
 
             ' The dimension names and their activation are set only for TyC articles, but the TyC
             ' rows below are read for every article whose code matches C1.
-            If Art.Art.Articulo_TyC Then
-                Art.Art.Nombre_DefinicionTyC_1 = "Talla"
-                Art.Art.Nombre_DefinicionTyC_2 = "Color"
-                Art.Art.Activar_DefinicionTyC_1 = True
-                Art.Art.Activar_DefinicionTyC_2 = True
+            If Art.Article.Articulo_TyC Then
+                Art.Article.Nombre_DefinicionTyC_1 = "Talla"
+                Art.Article.Nombre_DefinicionTyC_2 = "Color"
+                Art.Article.Activar_DefinicionTyC_1 = True
+                Art.Article.Activar_DefinicionTyC_2 = True
             End If
             ' TyC rows are matched on the text of column C1 against the article's column 1 as a
             ' string, not on a numeric Codigo.
@@ -935,143 +935,143 @@ Partial Public Class ArticleImporter
             Next
 
 
-            Art.Art.Descrip_Etiqueta_2 = ""
-            Art.Art.Descrip_Etiqueta_3 = ""
+            Art.Article.Descrip_Etiqueta_2 = ""
+            Art.Article.Descrip_Etiqueta_3 = ""
 
-            Art.Art.Es_Autoescandallado = False
+            Art.Article.Es_Autoescandallado = False
             ' The kitchen text is read straight from column 2, so it stays empty when the
             ' description fell back to "Descripción Genérica".
-            Art.Art.Descripcion_Cocina = DrFats.CampoString(2)
+            Art.Article.Descripcion_Cocina = DrFats.CampoString(2)
 
-            Art.Art.Descripcion_Graf_Lin_3 = ""
+            Art.Article.Descripcion_Graf_Lin_3 = ""
 
-            Art.Art.Libre1 = False
-            Art.Art.Libre2 = False
-            Art.Art.Libre3 = False
-            Art.Art.PLU_Descontar_Proporcion_2 = 0
-            Art.Art.PLU_Descontar_Proporcion_3 = 0
-            Art.Art.PLU_Descontar_Proporcion_4 = 0
-            Art.Art.PLU_Descontar_Proporcion_5 = 0
-            Art.Art.PLU_Descontar_Proporcion_6 = 0
-            Art.Art.PLU_Descontar_Proporcion_7 = 0
-            Art.Art.PLU_Descontar_Proporcion_8 = 0
-            Art.Art.PLU_Descontar_Proporcion_9 = 0
-            Art.Art.Activar_Coste_Manual_En_Ventas = False
-            Art.Art.Coste_Manual = 0
-            Art.Art.Fecha_Inicial_Oferta = zSQL.FechaMinima
-            Art.Art.Fecha_Final_Oferta = zSQL.FechaMinima
-            Art.Art.Tipo_Oferta_Activa = 0
-            Art.Art.Oferta1_Precio = 0
-            Art.Art.Oferta1_Dto = 0
-            Art.Art.Oferta2_Cada_x_Uds = 0
-            Art.Art.Oferta2_TipoPrecio_Primeras = 0
-            Art.Art.Oferta2_x_Uds_Regalo = 0
-            Art.Art.Oferta2_Plu_Regalo = 0
-            Art.Art.Oferta2_Dep_Regalo = 0
-            Art.Art.Oferta2_Descrip_Regalo = ""
-            Art.Art.Oferta3_Primeras_x_Uds = 0
-            Art.Art.Oferta3_TipoPrecio_Primeras = 0
-            Art.Art.Oferta3_Precio_Primeras = 0
-            Art.Art.Oferta3_Siguientes_x_Uds = 0
-            Art.Art.Oferta3_Precio_Siguientes = 0
-            Art.Art.Oferta4_Cada_x_Uds = 0
-            Art.Art.Oferta4_Precio = 0
-            Art.Art.Oferta5_Desde_x_Uds_1 = 0
-            Art.Art.Oferta5_Hasta_x_Uds_1 = 0
-            Art.Art.Oferta5_Precio_1 = 0
-            Art.Art.Oferta5_Descuento_1 = 0
-            Art.Art.Oferta5_Desde_x_Uds_2 = 0
-            Art.Art.Oferta5_Hasta_x_Uds_2 = 0
-            Art.Art.Oferta5_Precio_2 = 0
-            Art.Art.Oferta5_Descuento_2 = 0
-            Art.Art.Oferta5_Desde_x_Uds_3 = 0
-            Art.Art.Oferta5_Hasta_x_Uds_3 = 0
-            Art.Art.Oferta5_Precio_3 = 0
-            Art.Art.Oferta5_Descuento_3 = 0
-            Art.Art.Oferta5_Desde_x_Uds_4 = 0
-            Art.Art.Oferta5_Hasta_x_Uds_4 = 0
-            Art.Art.Oferta5_Precio_4 = 0
-            Art.Art.Oferta5_Descuento_4 = 0
-            Art.Art.Prefijo_Texto_Oferta = ""
-            Art.Art.Descripcion_Combinado = DrFats.CampoString(42)
-            Art.Art.Es_PlatoDeMenu = False
-            Art.Art.CodigoAsocMenu = 0
-            Art.Art.CodigoAsocPack = 0
-            Art.Art.CodigoAsocPerfilSuplementos = 0
-            Art.Art.PerfilSuplementos_Jalsavelnda = 0
-            Art.Art.CodigoAsocFastFood = 0
-            Art.Art.CodigoAsocSugerencias = 0
+            Art.Article.Libre1 = False
+            Art.Article.Libre2 = False
+            Art.Article.Libre3 = False
+            Art.Article.PLU_Descontar_Proporcion_2 = 0
+            Art.Article.PLU_Descontar_Proporcion_3 = 0
+            Art.Article.PLU_Descontar_Proporcion_4 = 0
+            Art.Article.PLU_Descontar_Proporcion_5 = 0
+            Art.Article.PLU_Descontar_Proporcion_6 = 0
+            Art.Article.PLU_Descontar_Proporcion_7 = 0
+            Art.Article.PLU_Descontar_Proporcion_8 = 0
+            Art.Article.PLU_Descontar_Proporcion_9 = 0
+            Art.Article.Activar_Coste_Manual_En_Ventas = False
+            Art.Article.Coste_Manual = 0
+            Art.Article.Fecha_Inicial_Oferta = zSQL.FechaMinima
+            Art.Article.Fecha_Final_Oferta = zSQL.FechaMinima
+            Art.Article.Tipo_Oferta_Activa = 0
+            Art.Article.Oferta1_Precio = 0
+            Art.Article.Oferta1_Dto = 0
+            Art.Article.Oferta2_Cada_x_Uds = 0
+            Art.Article.Oferta2_TipoPrecio_Primeras = 0
+            Art.Article.Oferta2_x_Uds_Regalo = 0
+            Art.Article.Oferta2_Plu_Regalo = 0
+            Art.Article.Oferta2_Dep_Regalo = 0
+            Art.Article.Oferta2_Descrip_Regalo = ""
+            Art.Article.Oferta3_Primeras_x_Uds = 0
+            Art.Article.Oferta3_TipoPrecio_Primeras = 0
+            Art.Article.Oferta3_Precio_Primeras = 0
+            Art.Article.Oferta3_Siguientes_x_Uds = 0
+            Art.Article.Oferta3_Precio_Siguientes = 0
+            Art.Article.Oferta4_Cada_x_Uds = 0
+            Art.Article.Oferta4_Precio = 0
+            Art.Article.Oferta5_Desde_x_Uds_1 = 0
+            Art.Article.Oferta5_Hasta_x_Uds_1 = 0
+            Art.Article.Oferta5_Precio_1 = 0
+            Art.Article.Oferta5_Descuento_1 = 0
+            Art.Article.Oferta5_Desde_x_Uds_2 = 0
+            Art.Article.Oferta5_Hasta_x_Uds_2 = 0
+            Art.Article.Oferta5_Precio_2 = 0
+            Art.Article.Oferta5_Descuento_2 = 0
+            Art.Article.Oferta5_Desde_x_Uds_3 = 0
+            Art.Article.Oferta5_Hasta_x_Uds_3 = 0
+            Art.Article.Oferta5_Precio_3 = 0
+            Art.Article.Oferta5_Descuento_3 = 0
+            Art.Article.Oferta5_Desde_x_Uds_4 = 0
+            Art.Article.Oferta5_Hasta_x_Uds_4 = 0
+            Art.Article.Oferta5_Precio_4 = 0
+            Art.Article.Oferta5_Descuento_4 = 0
+            Art.Article.Prefijo_Texto_Oferta = ""
+            Art.Article.Descripcion_Combinado = DrFats.CampoString(42)
+            Art.Article.Es_PlatoDeMenu = False
+            Art.Article.CodigoAsocMenu = 0
+            Art.Article.CodigoAsocPack = 0
+            Art.Article.CodigoAsocPerfilSuplementos = 0
+            Art.Article.PerfilSuplementos_Jalsavelnda = 0
+            Art.Article.CodigoAsocFastFood = 0
+            Art.Article.CodigoAsocSugerencias = 0
 
-            Art.Art.Descripcion_Combinado = DrFats.CampoString(42)
+            Art.Article.Descripcion_Combinado = DrFats.CampoString(42)
 
-            Art.Art.UltimaFechaUPC = zSQL.FechaMinima
-            Art.Art.Codigo_Maxipantalla_Asoc_Combinado = DrFats.CampoCodigo(132)
+            Art.Article.UltimaFechaUPC = zSQL.FechaMinima
+            Art.Article.Codigo_Maxipantalla_Asoc_Combinado = DrFats.CampoCodigo(132)
 
-            Art.Art.SDO_Por_Cada_Unidad = 0
+            Art.Article.SDO_Por_Cada_Unidad = 0
 
-            Art.Art.SDO_Aplicar_x_Unidades = 0
+            Art.Article.SDO_Aplicar_x_Unidades = 0
 
-            Art.Art.SDO_Tipo_Aplicar = 0
+            Art.Article.SDO_Tipo_Aplicar = 0
 
-            Art.Art.SDO_Plu_Aplicar = 0
+            Art.Article.SDO_Plu_Aplicar = 0
 
-            Art.Art.SDO_Depar_Aplicar = 0
+            Art.Article.SDO_Depar_Aplicar = 0
 
-            Art.Art.SDO_Tipo_Precio_Aplicar = 0
+            Art.Article.SDO_Tipo_Precio_Aplicar = 0
 
-            Art.Art.SDO_Desc_Texto_Oferta = ""
+            Art.Article.SDO_Desc_Texto_Oferta = ""
 
-            Art.Art.Articulo_Entrada = False
+            Art.Article.Articulo_Entrada = False
 
-            Art.Art.Comentario_TipoEntrada1 = ""
+            Art.Article.Comentario_TipoEntrada1 = ""
 
-            Art.Art.Comentario_TipoEntrada2 = ""
+            Art.Article.Comentario_TipoEntrada2 = ""
 
-            Art.Art.Comentario_TipoEntrada3 = ""
+            Art.Article.Comentario_TipoEntrada3 = ""
 
-            Art.Art.Adulto_Menos = 0
+            Art.Article.Adulto_Menos = 0
 
-            Art.Art.Tipo_Precio_Consumicion = 0
+            Art.Article.Tipo_Precio_Consumicion = 0
 
-            Art.Art.Numero_Consumiciones_Entrada = 0
+            Art.Article.Numero_Consumiciones_Entrada = 0
 
-            Art.Art.Articulo_Apto_Menores = False
+            Art.Article.Articulo_Apto_Menores = False
 
-            Art.Art.Articulo_Con_Num_Serie = False
+            Art.Article.Articulo_Con_Num_Serie = False
 
-            Art.Art.Pedir_Relaciones_Publicas = False
+            Art.Article.Pedir_Relaciones_Publicas = False
 
-            Art.Art.Opcion_Impresion_Entradas = 1
+            Art.Article.Opcion_Impresion_Entradas = 1
 
-            Art.Art.Opcion_Impresion_Consumiciones = 1
+            Art.Article.Opcion_Impresion_Consumiciones = 1
 
-            Art.Art.Disenyo_Entradas = ""
+            Art.Article.Disenyo_Entradas = ""
 
-            Art.Art.Disenyo_Consumiciones = ""
+            Art.Article.Disenyo_Consumiciones = ""
 
-            Art.Art.Es_Guardarropa = False
+            Art.Article.Es_Guardarropa = False
 
-            Art.Art.Numero_Prendas = 0
+            Art.Article.Numero_Prendas = 0
 
-            Art.Art.Num_Impresiones_Guardarropa = 0
-            Art.Art.Codigo_ConfigGuardarropa = 0
+            Art.Article.Num_Impresiones_Guardarropa = 0
+            Art.Article.Codigo_ConfigGuardarropa = 0
 
-            Art.Art.Articulo_Trazabilidad = False
+            Art.Article.Articulo_Trazabilidad = False
 
-            Art.Art.Perfil_Trazabilidad = 0
+            Art.Article.Perfil_Trazabilidad = 0
 
             ' 1 when the generic brand above was saved, otherwise 0.
-            Art.Art.Codigo_Marca = CodMarcaGral
+            Art.Article.Codigo_Marca = CodMarcaGral
 
-            Art.Art.Codigo_TipoArticulo = CodTipoGral
+            Art.Article.Codigo_TipoArticulo = CodTipoGral
 
-            Art.Art.Bloqueo_Compras = False
-            Art.Art.Motivo_Bloqueo_Compras = ""
+            Art.Article.Bloqueo_Compras = False
+            Art.Article.Motivo_Bloqueo_Compras = ""
 
-            Art.Art.Bloqueo_Ventas = False
-            Art.Art.Motivo_Bloqueo_Ventas = ""
+            Art.Article.Bloqueo_Ventas = False
+            Art.Article.Motivo_Bloqueo_Ventas = ""
 
-            Art.Art.Observaciones_Factur = ""
+            Art.Article.Observaciones_Factur = ""
 
             '**** Datos para los entornos de Taxes ***
             'Importante: Si es servicio echarle un vistazo a su tipo entity_act_services para asignarle la categoria correcta, algo más adelante del codigo esta implementado
@@ -1083,45 +1083,45 @@ Partial Public Class ArticleImporter
             If DrFats.CampoDecimal(27) = 2 OrElse DrFats.CampoDecimal(27) = 3 Then
                 ' A value of 2 or 3 in column 27 makes the article sellable at the TPV; any other
                 ' value makes it not sellable there.
-                Art.Art.Es_Articulo_Vendible_TPV = True
+                Art.Article.Es_Articulo_Vendible_TPV = True
             Else
-                Art.Art.Es_Articulo_Vendible_TPV = False
+                Art.Article.Es_Articulo_Vendible_TPV = False
             End If
             'true siempre, "ARTÍCULO RESTRINGIDO EMPRESA" se pone siempre a SI
-            Art.Art.Es_Articulo_Vendible_Gestion = True
+            Art.Article.Es_Articulo_Vendible_Gestion = True
 
             'Apartado 4 de art.1 de la ley 20/2025, de sostenibilidad energética añade un nuevo concepto: punto verde.
-            Art.Art.PuntoVerde_Por_Importe_Porcentaje = 0
-            Art.Art.PuntoVerde_Importe = 0
-            Art.Art.PuntoVerde_Porcentaje = 0
-            Art.Art.PuntoVerde_IncluirEnElPrecio = False
+            Art.Article.PuntoVerde_Por_Importe_Porcentaje = 0
+            Art.Article.PuntoVerde_Importe = 0
+            Art.Article.PuntoVerde_Porcentaje = 0
+            Art.Article.PuntoVerde_IncluirEnElPrecio = False
 
             'Articulos web
-            Art.Art.Articulo_Web = False
-            Art.Art.ArticuloDestacable_Web = False
-            Art.Art.Producto_Outlet = False
-            Art.Art.KeyWords = ""
+            Art.Article.Articulo_Web = False
+            Art.Article.ArticuloDestacable_Web = False
+            Art.Article.Producto_Outlet = False
+            Art.Article.KeyWords = ""
 
             'cuentas PGC
-            Art.Art.Cuenta_PGC_Compras = ""
-            Art.Art.Cuenta_PGC_Ventas = ""
-            Art.Art.NO_VenderComoInvitacion = False
+            Art.Article.Cuenta_PGC_Compras = ""
+            Art.Article.Cuenta_PGC_Ventas = ""
+            Art.Article.NO_VenderComoInvitacion = False
 
-            Art.Art.CodigoAsocTratamiento = 0
-            Art.Art.CodigoAsocBono = 0
+            Art.Article.CodigoAsocTratamiento = 0
+            Art.Article.CodigoAsocBono = 0
             ' With classification off, every article gets 1. With it on, departments found in
             ' nAbono give 1 and all others give 2. The department checked is the one read from
             ' column 40, before any fallback to 99 in the save loop.
             If AppConfiguration.ClasificarProductoServicio() Then
-                If nAbono.Contains(Art.Art.Cod_Depto_Venta) Then
-                    Art.Art.Producto_Servicio = 1
+                If nAbono.Contains(Art.Article.Cod_Depto_Venta) Then
+                    Art.Article.Producto_Servicio = 1
                 Else
-                    Art.Art.Producto_Servicio = 2
+                    Art.Article.Producto_Servicio = 2
                 End If
             Else
-                Art.Art.Producto_Servicio = 1
+                Art.Article.Producto_Servicio = 1
             End If
-            Art.Art.RegimenIvaForzado = -1
+            Art.Article.RegimenIvaForzado = -1
 
             ' The save is retried after each round of corrections. Every column in error that has
             ' a known fallback is replaced and logged, then Grabar runs again. An unlisted column
@@ -1131,7 +1131,7 @@ Partial Public Class ArticleImporter
             ' rest, including the whole second pass, are not imported.
             Do While Not Art.Grabar(False, True, True, True)
 
-                Dim DaC As DataColumn() = Art.Art.GetColumnsInError()
+                Dim DaC As DataColumn() = Art.Article.GetColumnsInError()
 
                 If DaC.Length > 0 Then
                     For Each dc As DataColumn In DaC
@@ -1140,37 +1140,37 @@ Partial Public Class ArticleImporter
                             ' Maxipantalla and the default supplier fall back to 0.
                             Case "Cod_IVA_Compra"
                                 TextoRichEdit("Código de Iva Compra " & DrFats.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.Cod_IVA_Compra = 99
+                                Art.Article.Cod_IVA_Compra = 99
                                 Continue For
                             Case "Codigo_IVA_Venta"
                                 TextoRichEdit("Código de Iva Venta  " & DrFats.CampoCodigo(67) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.Codigo_IVA_Venta = 99
+                                Art.Article.Codigo_IVA_Venta = 99
                                 Continue For
                             Case "Codigo_Maxipantalla_Asoc_Combinado"
                                 TextoRichEdit("Código de Maxipantalla  " & DrFats.CampoCodigo(132) & " inexistente, se configurará codigo 0", 1)
-                                Art.Art.Codigo_Maxipantalla_Asoc_Combinado = 0
+                                Art.Article.Codigo_Maxipantalla_Asoc_Combinado = 0
                                 Continue For
                             Case "CodFamilia"
                                 TextoRichEdit("Código de Familia  " & DrFats.CampoCodigo(3) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.CodFamilia = 99
+                                Art.Article.CodFamilia = 99
                                 Continue For
                             Case "CodSubfamilia"
                                 TextoRichEdit("Código de SubFamilia  " & DrFats.CampoCodigo(4) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.CodSubfamilia = 99
+                                Art.Article.CodSubfamilia = 99
                                 Continue For
                             Case "Proveedor_Por_Defecto"
                                 TextoRichEdit("Código de Proveedor  " & DrFats.CampoCodigo(135) & " inexistente. No se configurará", 1)
-                                Art.Art.Proveedor_Por_Defecto = 0
+                                Art.Article.Proveedor_Por_Defecto = 0
                                 Continue For
                             Case "Cod_Depto_Venta"
                                 TextoRichEdit("Código de Departamento  " & DrFats.CampoCodigo(40) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.Cod_Depto_Venta = 99
+                                Art.Article.Cod_Depto_Venta = 99
                                 Continue For
                             Case "Articulo_TyC"
                                 Continue For
                             Case "Temporada"
                                 TextoRichEdit("Temporada  " & DrFats.CampoString(39, 4) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.Temporada = "1"
+                                Art.Article.Temporada = "1"
                                 Continue For
                             Case Else
                                 Dim m As String
@@ -1202,55 +1202,55 @@ Partial Public Class ArticleImporter
 
             Art.Nuevo(DrFats.CampoCodigo(1))
 
-            Art.Art.Descripcion = DrFats.CampoString(2)
+            Art.Article.Descripcion = DrFats.CampoString(2)
 
             'Esto corrige el codigo de familia y subfamilia creados en el paso de datos. Pasaba a veces
             'Que el articulo tenia un codigo 0 (antes null) que impedia el funcionamiento. Corregirlo en origen
             'Para dejarlo en 99
-            If Art.Art.Descripcion = "" Then Art.Art.Descripcion = "Descripción Genérica"
+            If Art.Article.Descripcion = "" Then Art.Article.Descripcion = "Descripción Genérica"
 
-            Art.Art.CodFamilia = DrFats.CampoCodigo(3)
+            Art.Article.CodFamilia = DrFats.CampoCodigo(3)
 
-            Art.Art.CodSubfamilia = DrFats.CampoCodigo(4)
+            Art.Article.CodSubfamilia = DrFats.CampoCodigo(4)
 
-            Art.Art.Es_Inventariable = DrFats.CampoLogico(24)
+            Art.Article.Es_Inventariable = DrFats.CampoLogico(24)
 
-            Art.Art.Cod_IVA_Compra = DrFats.CampoCodigo(19)
+            Art.Article.Cod_IVA_Compra = DrFats.CampoCodigo(19)
 
-            Art.Art.Uds_Iniciales = 0
+            Art.Article.Uds_Iniciales = 0
 
-            Art.Art.Importe_Inicial = 0
+            Art.Article.Importe_Inicial = 0
 
-            Art.Art.Uds_Compra = 0
+            Art.Article.Uds_Compra = 0
 
-            Art.Art.Importe_Compra = 0
+            Art.Article.Importe_Compra = 0
 
-            Art.Art.PMC = 0
+            Art.Article.PMC = 0
 
-            Art.Art.UPC = 0
+            Art.Article.UPC = 0
 
-            Art.Art.Proveedor_Por_Defecto = 0
+            Art.Article.Proveedor_Por_Defecto = 0
 
-            Art.Art.Tipo_Envase_Unidad = ""
+            Art.Article.Tipo_Envase_Unidad = ""
 
-            Art.Art.Uds_Por_Caja = DrFats.CampoDecimal(35)
+            Art.Article.Uds_Por_Caja = DrFats.CampoDecimal(35)
 
-            Art.Art.Precio_Por_Caja = 0
+            Art.Article.Precio_Por_Caja = 0
 
-            Art.Art.Emitir_Etiqueta = DrFats.CampoLogico(37)
-            Art.Art.Descrip_Etiqueta_1 = DrFats.CampoString(123)
+            Art.Article.Emitir_Etiqueta = DrFats.CampoLogico(37)
+            Art.Article.Descrip_Etiqueta_1 = DrFats.CampoString(123)
 
-            Art.Art.Proporcion_Ud_Superior = 1
+            Art.Article.Proporcion_Ud_Superior = 1
 
 
-            Art.Art.Precio_Venta_Ud_Superior = 0
+            Art.Article.Precio_Venta_Ud_Superior = 0
 
-            Art.Art.Es_Escandallado = DrFats.CampoLogico(8)
+            Art.Article.Es_Escandallado = DrFats.CampoLogico(8)
 
             'No dar valor a unidades escandalladas, se pierden, debemos hacer grabar 1 por cada linea de escandallo, para saber que esta escandallado
             'y luego sobreescribrir los valores. Comprobar que los valores no se corrompan respecto al campo tipo de código, escandallable o propio
 
-            If Art.Art.Es_Escandallado Then
+            If Art.Article.Es_Escandallado Then
 
 
                 Dim Escandallados As New List(Of Long)
@@ -1263,11 +1263,11 @@ Partial Public Class ArticleImporter
                 Dim LineasEsc As DataRow() = TArticulosEscandallos_FATS.Select("Codigo=" & DrFats.CampoCodigo(1))
                 If LineasEsc.Length > 0 Then
                     If DrFats.CampoCodigo(1) = CLng(LineasEsc(0)(1)) Then
-                        Art.Art.Tipo_Escandallo = 2
-                        Art.Art.Es_Autoescandallado = True
+                        Art.Article.Tipo_Escandallo = 2
+                        Art.Article.Es_Autoescandallado = True
                     Else
-                        Art.Art.Tipo_Escandallo = 3
-                        Art.Art.Es_Autoescandallado = False
+                        Art.Article.Tipo_Escandallo = 3
+                        Art.Article.Es_Autoescandallado = False
                     End If
                 End If
 
@@ -1313,33 +1313,33 @@ Partial Public Class ArticleImporter
 
             End If
 
-            Art.Art.Uds_Escandalladas = DrFats.CampoDecimal(9)
-            Art.Art.Total_Escandallo_A_PMC = DrFats.CampoDecimal(10)
-            Art.Art.Total_Escandallo_A_UPC = DrFats.CampoDecimal(11)
+            Art.Article.Uds_Escandalladas = DrFats.CampoDecimal(9)
+            Art.Article.Total_Escandallo_A_PMC = DrFats.CampoDecimal(10)
+            Art.Article.Total_Escandallo_A_UPC = DrFats.CampoDecimal(11)
 
-            Art.Art.Cambiar_PVP_Entrar_AlbaC = False
+            Art.Article.Cambiar_PVP_Entrar_AlbaC = False
 
-            Art.Art.Por_Increm_Precio_1 = 0
+            Art.Article.Por_Increm_Precio_1 = 0
 
-            Art.Art.Por_Increm_Precio_2 = 0
+            Art.Article.Por_Increm_Precio_2 = 0
 
-            Art.Art.Por_Increm_Precio_3 = 0
+            Art.Article.Por_Increm_Precio_3 = 0
 
-            Art.Art.Por_Increm_Precio_4 = 0
+            Art.Article.Por_Increm_Precio_4 = 0
 
-            Art.Art.Por_Increm_Precio_5 = 0
+            Art.Article.Por_Increm_Precio_5 = 0
 
-            Art.Art.Tipo_Redondeo = 1
+            Art.Article.Tipo_Redondeo = 1
 
-            Art.Art.Multiplo_Redondeo = 0
+            Art.Article.Multiplo_Redondeo = 0
 
-            Art.Art.No_Dto_Compra_Calculo_Coste = False
+            Art.Article.No_Dto_Compra_Calculo_Coste = False
 
-            Art.Art.Cambiar_Precio_Si_Result_Mayor_Actual = False
+            Art.Article.Cambiar_Precio_Si_Result_Mayor_Actual = False
 
-            Art.Art.Es_Coeficientes = False
+            Art.Article.Es_Coeficientes = False
 
-            Art.Art.Cod_Depto_Venta = DrFats.CampoCodigo(40)
+            Art.Article.Cod_Depto_Venta = DrFats.CampoCodigo(40)
 
             Try
                 NombreArchivo = My.Computer.FileSystem.GetName(DrFats.CampoString(41))
@@ -1349,311 +1349,311 @@ Partial Public Class ArticleImporter
             Catch ex As Exception
                 NombreArchivo = ""
             End Try
-            Art.Art.Ruta_Grafico = NombreArchivo
+            Art.Article.Ruta_Grafico = NombreArchivo
 
-            Art.Art.Descripcion_Abreviada = DrFats.CampoString(42)
+            Art.Article.Descripcion_Abreviada = DrFats.CampoString(42)
 
-            Art.Art.Descripcion_Ticket = DrFats.CampoString(43)
+            Art.Article.Descripcion_Ticket = DrFats.CampoString(43)
 
-            Art.Art.Descripcion_Display = DrFats.CampoString(44)
+            Art.Article.Descripcion_Display = DrFats.CampoString(44)
 
-            Art.Art.Descripcion_Graf_Lin_1 = DrFats.CampoString(45)
+            Art.Article.Descripcion_Graf_Lin_1 = DrFats.CampoString(45)
 
-            Art.Art.Descripcion_Graf_Lin_2 = DrFats.CampoString(46)
+            Art.Article.Descripcion_Graf_Lin_2 = DrFats.CampoString(46)
 
-            Art.Art.Color_Fondo = RGB(0, 170, 0)
+            Art.Article.Color_Fondo = RGB(0, 170, 0)
 
-            Art.Art.Color_Letra = RGB(255, 255, 255)
+            Art.Article.Color_Letra = RGB(255, 255, 255)
 
-            Art.Art.Codigo_IVA_Venta = DrFats.CampoCodigo(67)
+            Art.Article.Codigo_IVA_Venta = DrFats.CampoCodigo(67)
 
-            Art.Art.Impresora_Aux = DrFats.CampoDecimal(130).ToString
+            Art.Article.Impresora_Aux = DrFats.CampoDecimal(130).ToString
 
-            Art.Art.Es_Vendible = DrFats.CampoLogico(70)
+            Art.Article.Es_Vendible = DrFats.CampoLogico(70)
 
-            Art.Art.Es_Descripcion_Libre = DrFats.CampoLogico(131)
+            Art.Article.Es_Descripcion_Libre = DrFats.CampoLogico(131)
 
-            Art.Art.Es_Confirmacion_Precio = False
+            Art.Article.Es_Confirmacion_Precio = False
 
-            Art.Art.Es_Peso = DrFats.CampoLogico(69)
+            Art.Article.Es_Peso = DrFats.CampoLogico(69)
 
-            Art.Art.Es_Comisionable = DrFats.CampoLogico(71)
+            Art.Article.Es_Comisionable = DrFats.CampoLogico(71)
 
-            Art.Art.Es_Articulo_Dos_Por_Uno = DrFats.CampoLogico(80)
+            Art.Article.Es_Articulo_Dos_Por_Uno = DrFats.CampoLogico(80)
 
-            Art.Art.Es_No_Imprimir_Ticket_Si_Cero = False
+            Art.Article.Es_No_Imprimir_Ticket_Si_Cero = False
 
-            Art.Art.Es_No_Avisar_Si_Precio_O_Uds_Cero = False
+            Art.Article.Es_No_Avisar_Si_Precio_O_Uds_Cero = False
 
-            Art.Art.Es_Avisar_Modific_Precio_Peso = False
+            Art.Article.Es_Avisar_Modific_Precio_Peso = False
 
-            Art.Art.Articulo_TyC = DrFats.CampoLogico(38)
+            Art.Article.Articulo_TyC = DrFats.CampoLogico(38)
 
             If DrFats.CampoString(39, 4) = "1" Then
-                Art.Art.Temporada = "BDP" & DrFats.CampoString(39, 4)
+                Art.Article.Temporada = "BDP" & DrFats.CampoString(39, 4)
             Else
-                Art.Art.Temporada = DrFats.CampoString(39, 4)
+                Art.Article.Temporada = DrFats.CampoString(39, 4)
             End If
 
-            If Art.Art.Articulo_TyC AndAlso Art.Art.Temporada = "" Then
-                Art.Art.Temporada = "99"
+            If Art.Article.Articulo_TyC AndAlso Art.Article.Temporada = "" Then
+                Art.Article.Temporada = "99"
             End If
 
             'Decíamos y hemos establecido que si al artículo se le añade una T en la definicion de temporada
             'esto significaba que no queria que se aplicara el precio de los artículos TYC.
             'Se establece un check en artículos para ser compatibles con esto
-            Art.Art.Aplicar_Precio_PorTyc = Not DrFats.CampoLogico(119)
+            Art.Article.Aplicar_Precio_PorTyc = Not DrFats.CampoLogico(119)
 
-            Art.Art.Precio_Rebajas_1 = 0
+            Art.Article.Precio_Rebajas_1 = 0
 
-            Art.Art.Precio_Rebajas_2 = 0
+            Art.Article.Precio_Rebajas_2 = 0
 
-            Art.Art.Precio_Rebajas_3 = 0
+            Art.Article.Precio_Rebajas_3 = 0
 
-            Art.Art.Sumar_Restar_AlFinal = 0
+            Art.Article.Sumar_Restar_AlFinal = 0
 
-            Art.Art.Modelo = ""
+            Art.Article.Modelo = ""
 
-            Art.Art.PVP1 = DrFats.CampoDecimal(47)
+            Art.Article.PVP1 = DrFats.CampoDecimal(47)
 
-            Art.Art.PVP2 = DrFats.CampoDecimal(48)
+            Art.Article.PVP2 = DrFats.CampoDecimal(48)
 
-            Art.Art.PVP3 = DrFats.CampoDecimal(49)
+            Art.Article.PVP3 = DrFats.CampoDecimal(49)
 
-            Art.Art.PVP4 = DrFats.CampoDecimal(50)
+            Art.Article.PVP4 = DrFats.CampoDecimal(50)
 
-            Art.Art.PVP5 = DrFats.CampoDecimal(51)
+            Art.Article.PVP5 = DrFats.CampoDecimal(51)
 
-            Art.Art.Dto1 = DrFats.CampoDecimal(52)
+            Art.Article.Dto1 = DrFats.CampoDecimal(52)
 
-            Art.Art.Dto2 = DrFats.CampoDecimal(53)
+            Art.Article.Dto2 = DrFats.CampoDecimal(53)
 
-            Art.Art.Dto3 = DrFats.CampoDecimal(54)
+            Art.Article.Dto3 = DrFats.CampoDecimal(54)
 
-            Art.Art.Dto4 = DrFats.CampoDecimal(55)
+            Art.Article.Dto4 = DrFats.CampoDecimal(55)
 
-            Art.Art.Dto5 = DrFats.CampoDecimal(56)
+            Art.Article.Dto5 = DrFats.CampoDecimal(56)
 
-            Art.Art.AplicarDtosDelArticuloEn_Combinados = False
+            Art.Article.AplicarDtosDelArticuloEn_Combinados = False
 
-            Art.Art.AplicarDtosDelArticuloEn_Proporciones = False
+            Art.Article.AplicarDtosDelArticuloEn_Proporciones = False
 
-            Art.Art.AplicarDtosDelArticuloEn_Tyc = False
+            Art.Article.AplicarDtosDelArticuloEn_Tyc = False
 
-            Art.Art.Por_Comision1 = DrFats.CampoDecimal(72)
+            Art.Article.Por_Comision1 = DrFats.CampoDecimal(72)
 
-            Art.Art.Por_Comision2 = DrFats.CampoDecimal(73)
+            Art.Article.Por_Comision2 = DrFats.CampoDecimal(73)
 
-            Art.Art.Por_Comision3 = DrFats.CampoDecimal(74)
+            Art.Article.Por_Comision3 = DrFats.CampoDecimal(74)
 
-            Art.Art.Por_Comision4 = DrFats.CampoDecimal(75)
+            Art.Article.Por_Comision4 = DrFats.CampoDecimal(75)
 
-            Art.Art.Por_Comision5 = DrFats.CampoDecimal(76)
+            Art.Article.Por_Comision5 = DrFats.CampoDecimal(76)
 
-            Art.Art.Descripcion_Proporcion_1 = ""
+            Art.Article.Descripcion_Proporcion_1 = ""
 
-            Art.Art.Es_Activar_Proporcion_2 = DrFats.CampoLogico(82)
+            Art.Article.Es_Activar_Proporcion_2 = DrFats.CampoLogico(82)
 
-            Art.Art.Es_Activar_Proporcion_3 = DrFats.CampoLogico(90)
+            Art.Article.Es_Activar_Proporcion_3 = DrFats.CampoLogico(90)
 
-            Art.Art.Es_Activar_Proporcion_4 = False
+            Art.Article.Es_Activar_Proporcion_4 = False
 
-            Art.Art.Es_Activar_Proporcion_5 = False
+            Art.Article.Es_Activar_Proporcion_5 = False
 
-            Art.Art.Es_Activar_Proporcion_6 = False
+            Art.Article.Es_Activar_Proporcion_6 = False
 
-            Art.Art.Es_Activar_Proporcion_7 = False
+            Art.Article.Es_Activar_Proporcion_7 = False
 
-            Art.Art.Es_Activar_Proporcion_8 = False
+            Art.Article.Es_Activar_Proporcion_8 = False
 
-            Art.Art.Es_Activar_Proporcion_9 = False
+            Art.Article.Es_Activar_Proporcion_9 = False
 
-            Art.Art.Cantidad_Descontar_Proporcion_2 = DrFats.CampoDecimal(89)
+            Art.Article.Cantidad_Descontar_Proporcion_2 = DrFats.CampoDecimal(89)
 
-            Art.Art.Cantidad_Descontar_Proporcion_3 = DrFats.CampoDecimal(97)
+            Art.Article.Cantidad_Descontar_Proporcion_3 = DrFats.CampoDecimal(97)
 
-            Art.Art.Cantidad_Descontar_Proporcion_4 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_4 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_5 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_5 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_6 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_6 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_7 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_7 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_8 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_8 = 0
 
-            Art.Art.Cantidad_Descontar_Proporcion_9 = 0
+            Art.Article.Cantidad_Descontar_Proporcion_9 = 0
 
-            Art.Art.Descripcion_Proporcion_2 = DrFats.CampoString(83)
+            Art.Article.Descripcion_Proporcion_2 = DrFats.CampoString(83)
 
-            Art.Art.Descripcion_Proporcion_3 = DrFats.CampoString(91)
+            Art.Article.Descripcion_Proporcion_3 = DrFats.CampoString(91)
 
-            Art.Art.Descripcion_Proporcion_4 = ""
+            Art.Article.Descripcion_Proporcion_4 = ""
 
-            Art.Art.Descripcion_Proporcion_5 = ""
+            Art.Article.Descripcion_Proporcion_5 = ""
 
-            Art.Art.Descripcion_Proporcion_6 = ""
+            Art.Article.Descripcion_Proporcion_6 = ""
 
-            Art.Art.Descripcion_Proporcion_7 = ""
+            Art.Article.Descripcion_Proporcion_7 = ""
 
-            Art.Art.Descripcion_Proporcion_8 = ""
+            Art.Article.Descripcion_Proporcion_8 = ""
 
-            Art.Art.Descripcion_Proporcion_9 = ""
+            Art.Article.Descripcion_Proporcion_9 = ""
 
-            Art.Art.PVP1_Proporcion_2 = DrFats.CampoDecimal(84)
+            Art.Article.PVP1_Proporcion_2 = DrFats.CampoDecimal(84)
 
-            Art.Art.PVP1_Proporcion_3 = DrFats.CampoDecimal(92)
+            Art.Article.PVP1_Proporcion_3 = DrFats.CampoDecimal(92)
 
-            Art.Art.PVP1_Proporcion_4 = 0
+            Art.Article.PVP1_Proporcion_4 = 0
 
-            Art.Art.PVP1_Proporcion_5 = 0
+            Art.Article.PVP1_Proporcion_5 = 0
 
-            Art.Art.PVP1_Proporcion_6 = 0
+            Art.Article.PVP1_Proporcion_6 = 0
 
-            Art.Art.PVP1_Proporcion_7 = 0
+            Art.Article.PVP1_Proporcion_7 = 0
 
-            Art.Art.PVP1_Proporcion_8 = 0
+            Art.Article.PVP1_Proporcion_8 = 0
 
-            Art.Art.PVP1_Proporcion_9 = 0
+            Art.Article.PVP1_Proporcion_9 = 0
 
-            Art.Art.PVP2_Proporcion_2 = DrFats.CampoDecimal(85)
+            Art.Article.PVP2_Proporcion_2 = DrFats.CampoDecimal(85)
 
-            Art.Art.PVP2_Proporcion_3 = DrFats.CampoDecimal(93)
+            Art.Article.PVP2_Proporcion_3 = DrFats.CampoDecimal(93)
 
-            Art.Art.PVP2_Proporcion_4 = 0
+            Art.Article.PVP2_Proporcion_4 = 0
 
-            Art.Art.PVP2_Proporcion_5 = 0
+            Art.Article.PVP2_Proporcion_5 = 0
 
-            Art.Art.PVP2_Proporcion_6 = 0
+            Art.Article.PVP2_Proporcion_6 = 0
 
-            Art.Art.PVP2_Proporcion_7 = 0
+            Art.Article.PVP2_Proporcion_7 = 0
 
-            Art.Art.PVP2_Proporcion_8 = 0
+            Art.Article.PVP2_Proporcion_8 = 0
 
-            Art.Art.PVP2_Proporcion_9 = 0
+            Art.Article.PVP2_Proporcion_9 = 0
 
-            Art.Art.PVP3_Proporcion_2 = DrFats.CampoDecimal(86)
+            Art.Article.PVP3_Proporcion_2 = DrFats.CampoDecimal(86)
 
-            Art.Art.PVP3_Proporcion_3 = DrFats.CampoDecimal(94)
+            Art.Article.PVP3_Proporcion_3 = DrFats.CampoDecimal(94)
 
-            Art.Art.PVP3_Proporcion_4 = 0
+            Art.Article.PVP3_Proporcion_4 = 0
 
-            Art.Art.PVP3_Proporcion_5 = 0
+            Art.Article.PVP3_Proporcion_5 = 0
 
-            Art.Art.PVP3_Proporcion_6 = 0
+            Art.Article.PVP3_Proporcion_6 = 0
 
-            Art.Art.PVP3_Proporcion_7 = 0
+            Art.Article.PVP3_Proporcion_7 = 0
 
-            Art.Art.PVP3_Proporcion_8 = 0
+            Art.Article.PVP3_Proporcion_8 = 0
 
-            Art.Art.PVP3_Proporcion_9 = 0
+            Art.Article.PVP3_Proporcion_9 = 0
 
-            Art.Art.PVP4_Proporcion_2 = DrFats.CampoDecimal(87)
+            Art.Article.PVP4_Proporcion_2 = DrFats.CampoDecimal(87)
 
-            Art.Art.PVP4_Proporcion_3 = DrFats.CampoDecimal(95)
+            Art.Article.PVP4_Proporcion_3 = DrFats.CampoDecimal(95)
 
-            Art.Art.PVP4_Proporcion_4 = 0
+            Art.Article.PVP4_Proporcion_4 = 0
 
-            Art.Art.PVP4_Proporcion_5 = 0
+            Art.Article.PVP4_Proporcion_5 = 0
 
-            Art.Art.PVP4_Proporcion_6 = 0
+            Art.Article.PVP4_Proporcion_6 = 0
 
-            Art.Art.PVP4_Proporcion_7 = 0
+            Art.Article.PVP4_Proporcion_7 = 0
 
-            Art.Art.PVP4_Proporcion_8 = 0
+            Art.Article.PVP4_Proporcion_8 = 0
 
-            Art.Art.PVP4_Proporcion_9 = 0
+            Art.Article.PVP4_Proporcion_9 = 0
 
-            Art.Art.PVP5_Proporcion_2 = DrFats.CampoDecimal(88)
+            Art.Article.PVP5_Proporcion_2 = DrFats.CampoDecimal(88)
 
-            Art.Art.PVP5_Proporcion_3 = DrFats.CampoDecimal(96)
+            Art.Article.PVP5_Proporcion_3 = DrFats.CampoDecimal(96)
 
-            Art.Art.PVP5_Proporcion_4 = 0
+            Art.Article.PVP5_Proporcion_4 = 0
 
-            Art.Art.PVP5_Proporcion_5 = 0
+            Art.Article.PVP5_Proporcion_5 = 0
 
-            Art.Art.PVP5_Proporcion_6 = 0
+            Art.Article.PVP5_Proporcion_6 = 0
 
-            Art.Art.PVP5_Proporcion_7 = 0
+            Art.Article.PVP5_Proporcion_7 = 0
 
-            Art.Art.PVP5_Proporcion_8 = 0
+            Art.Article.PVP5_Proporcion_8 = 0
 
-            Art.Art.PVP5_Proporcion_9 = 0
+            Art.Article.PVP5_Proporcion_9 = 0
 
             ' This pass always sets profile 1; the first pass depends on UsaPerfilComentarios.
-            Art.Art.Codigo_Perfil_Comentario = 1
+            Art.Article.Codigo_Perfil_Comentario = 1
 
-            Art.Art.PerfilComentarios_Jalsavelnda = 0
+            Art.Article.PerfilComentarios_Jalsavelnda = 0
 
-            Art.Art.Articulo_Con_Alergias = False
+            Art.Article.Articulo_Con_Alergias = False
 
-            Art.Art.Descripcion_Ampliada = ""
+            Art.Article.Descripcion_Ampliada = ""
 
-            Art.Art.Descripcion_Adicional = ""
+            Art.Article.Descripcion_Adicional = ""
 
-            Art.Art.PerfilComentarios_SyleNex = 0
+            Art.Article.PerfilComentarios_SyleNex = 0
 
-            Art.Art.RutaGrafico_SyleNex = ""
+            Art.Article.RutaGrafico_SyleNex = ""
 
-            Art.Art.Es_Combinable = DrFats.CampoLogico(68)
+            Art.Article.Es_Combinable = DrFats.CampoLogico(68)
 
-            Art.Art.Precio_Base_Combinado_1 = DrFats.CampoDecimal(57)
+            Art.Article.Precio_Base_Combinado_1 = DrFats.CampoDecimal(57)
 
-            Art.Art.Precio_Base_Combinado_2 = DrFats.CampoDecimal(58)
+            Art.Article.Precio_Base_Combinado_2 = DrFats.CampoDecimal(58)
 
-            Art.Art.Precio_Base_Combinado_3 = DrFats.CampoDecimal(59)
+            Art.Article.Precio_Base_Combinado_3 = DrFats.CampoDecimal(59)
 
-            Art.Art.Precio_Base_Combinado_4 = DrFats.CampoDecimal(60)
+            Art.Article.Precio_Base_Combinado_4 = DrFats.CampoDecimal(60)
 
-            Art.Art.Precio_Base_Combinado_5 = DrFats.CampoDecimal(61)
+            Art.Article.Precio_Base_Combinado_5 = DrFats.CampoDecimal(61)
 
-            Art.Art.Precio_Aux_Combinado_1 = DrFats.CampoDecimal(62)
+            Art.Article.Precio_Aux_Combinado_1 = DrFats.CampoDecimal(62)
 
-            Art.Art.Precio_Aux_Combinado_2 = DrFats.CampoDecimal(63)
+            Art.Article.Precio_Aux_Combinado_2 = DrFats.CampoDecimal(63)
 
-            Art.Art.Precio_Aux_Combinado_3 = DrFats.CampoDecimal(64)
+            Art.Article.Precio_Aux_Combinado_3 = DrFats.CampoDecimal(64)
 
-            Art.Art.Precio_Aux_Combinado_4 = DrFats.CampoDecimal(65)
+            Art.Article.Precio_Aux_Combinado_4 = DrFats.CampoDecimal(65)
 
-            Art.Art.Precio_Aux_Combinado_5 = DrFats.CampoDecimal(66)
+            Art.Article.Precio_Aux_Combinado_5 = DrFats.CampoDecimal(66)
 
-            Art.Art.Es_Activar_Siempre_Combinado = False
+            Art.Article.Es_Activar_Siempre_Combinado = False
 
-            Art.Art.Obligatoriedad_Combinado = 3
+            Art.Article.Obligatoriedad_Combinado = 3
 
-            Art.Art.Tipo_Asociacion_Combinado = DrFats.CampoDecimal(121)
+            Art.Article.Tipo_Asociacion_Combinado = DrFats.CampoDecimal(121)
 
-            Art.Art.Codigo_Depto_Asoc_Combinado = DrFats.CampoCodigo(120)
+            Art.Article.Codigo_Depto_Asoc_Combinado = DrFats.CampoCodigo(120)
 
             'Campos añadidos recientemente de puntos VellaLio
-            Art.Art.Es_Articulo_Con_Puntos = DrFats.CampoLogico(124)
-            Art.Art.Puntos_Extra = DrFats.CampoDecimal(125)
-            Art.Art.Puntos_Por_Cada_X_Importe = 0
-            Art.Art.Puntos_Regalar_Y_Puntos = 0
+            Art.Article.Es_Articulo_Con_Puntos = DrFats.CampoLogico(124)
+            Art.Article.Puntos_Extra = DrFats.CampoDecimal(125)
+            Art.Article.Puntos_Por_Cada_X_Importe = 0
+            Art.Article.Puntos_Regalar_Y_Puntos = 0
 
             'Sólo FATS
-            Art.Art.Es_Articulo_Regalo = DrFats.CampoLogico(126)
-            Art.Art.Puntos_Necesarios_Articulo_Regalo = DrFats.CampoDecimal(127)
+            Art.Article.Es_Articulo_Regalo = DrFats.CampoLogico(126)
+            Art.Article.Puntos_Necesarios_Articulo_Regalo = DrFats.CampoDecimal(127)
 
-            Art.Art.Es_Modificado_Etiquetas = DrFats.CampoLogico(81)
+            Art.Article.Es_Modificado_Etiquetas = DrFats.CampoLogico(81)
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_1 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_1 = False
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_2 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_2 = False
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_3 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_3 = False
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_4 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_4 = False
 
-            Art.Art.Es_Modificado_Etiquetas_PrecioDto_5 = False
+            Art.Article.Es_Modificado_Etiquetas_PrecioDto_5 = False
 
-            Art.Art.ActivarComentAuto = False
+            Art.Article.ActivarComentAuto = False
 
-            Art.Art.Precio_Modificable = DrFats.CampoLogico(134)
+            Art.Article.Precio_Modificable = DrFats.CampoLogico(134)
 
-            Art.Art.Articulo_Inactivo = False
+            Art.Article.Articulo_Inactivo = False
 
-            Art.Art.FechaUltimaModificacion = zSQL.FechaMinima
+            Art.Article.FechaUltimaModificacion = zSQL.FechaMinima
 
             Filas = 0
             'Insertamos los Precios Pactados
@@ -1726,25 +1726,25 @@ Partial Public Class ArticleImporter
                     Filas += 1
 
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 1
                     drTarifa.Linea = Filas
 
                     If Es_Tarifa_1_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP1
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP1
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP1
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP1
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(52)
                     drTarifa.Dto2 = 0
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 1 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
@@ -1756,26 +1756,26 @@ Partial Public Class ArticleImporter
                     Filas += 1
 
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 2
                     drTarifa.Linea = Filas
 
                     If Es_Tarifa_2_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP2
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP2
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP2
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP2
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(53)
                     drTarifa.Dto2 = 0
 
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 2 del artículo " & DrFats.CampoCodigo(1), 1)
@@ -1788,26 +1788,26 @@ Partial Public Class ArticleImporter
                     Filas += 1
 
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 3
                     drTarifa.Linea = Filas
 
                     If Es_Tarifa_3_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP3
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP3
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP3
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP3
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(54)
                     drTarifa.Dto2 = 0
 
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 3 del artículo " & DrFats.CampoCodigo(1), 1)
@@ -1820,26 +1820,26 @@ Partial Public Class ArticleImporter
                 If Es_Tarifa_4_Con_Iva Then
                     Filas += 1
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 4
                     drTarifa.Linea = Filas
 
                     If Es_Tarifa_4_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP4
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP4
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP4
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP4
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(55)
                     drTarifa.Dto2 = 0
 
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 4 del artículo " & DrFats.CampoCodigo(1), 1)
@@ -1853,27 +1853,27 @@ Partial Public Class ArticleImporter
                     Filas += 1
 
                     drTarifa = Art.Lin(6).NewRow
-                    drTarifa.Codigo = Art.Art.Codigo
+                    drTarifa.Codigo = Art.Article.Codigo
                     drTarifa.Codigo_Tarifa = 5
                     drTarifa.Linea = Filas
 
 
                     If Es_Tarifa_5_Activa Then
-                        drTarifa.Precio_Con_IVA = Art.Art.PVP5
+                        drTarifa.Precio_Con_IVA = Art.Article.PVP5
                         drTarifa.Precio_Sin_IVA = 0
                     Else
                         drTarifa.Precio_Con_IVA = 0
-                        drTarifa.Precio_Sin_IVA = Art.Art.PVP5
+                        drTarifa.Precio_Sin_IVA = Art.Article.PVP5
                     End If
 
                     drTarifa.Dto1 = DrFats.CampoDecimal(56)
                     drTarifa.Dto2 = 0
 
-                    drTarifa.Comision1 = Art.Art.Por_Comision1
-                    drTarifa.Comision2 = Art.Art.Por_Comision2
-                    drTarifa.Comision3 = Art.Art.Por_Comision3
-                    drTarifa.Comision4 = Art.Art.Por_Comision4
-                    drTarifa.Comision5 = Art.Art.Por_Comision5
+                    drTarifa.Comision1 = Art.Article.Por_Comision1
+                    drTarifa.Comision2 = Art.Article.Por_Comision2
+                    drTarifa.Comision3 = Art.Article.Por_Comision3
+                    drTarifa.Comision4 = Art.Article.Por_Comision4
+                    drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
                         TextoRichEdit("Revisar Tarifa 5 del artículo " & DrFats.CampoCodigo(1), 1)
@@ -1884,11 +1884,11 @@ Partial Public Class ArticleImporter
 
             End If
 
-            If Art.Art.Articulo_TyC Then
-                Art.Art.Nombre_DefinicionTyC_1 = "Talla"
-                Art.Art.Nombre_DefinicionTyC_2 = "Color"
-                Art.Art.Activar_DefinicionTyC_1 = True
-                Art.Art.Activar_DefinicionTyC_2 = True
+            If Art.Article.Articulo_TyC Then
+                Art.Article.Nombre_DefinicionTyC_1 = "Talla"
+                Art.Article.Nombre_DefinicionTyC_2 = "Color"
+                Art.Article.Activar_DefinicionTyC_1 = True
+                Art.Article.Activar_DefinicionTyC_2 = True
             End If
             For Each DrGralLinTyc In TartiuclosTyc_FATS.Select("C1='" & DrFats.CampoString(1) & "'")
 
@@ -1981,139 +1981,139 @@ Partial Public Class ArticleImporter
             Next
 
 
-            Art.Art.Descrip_Etiqueta_2 = ""
-            Art.Art.Descrip_Etiqueta_3 = ""
-            Art.Art.Descripcion_Cocina = DrFats.CampoString(2)
+            Art.Article.Descrip_Etiqueta_2 = ""
+            Art.Article.Descrip_Etiqueta_3 = ""
+            Art.Article.Descripcion_Cocina = DrFats.CampoString(2)
 
-            Art.Art.Descripcion_Graf_Lin_3 = ""
+            Art.Article.Descripcion_Graf_Lin_3 = ""
 
-            Art.Art.Libre1 = False
-            Art.Art.Libre2 = False
-            Art.Art.Libre3 = False
-            Art.Art.PLU_Descontar_Proporcion_2 = 0
-            Art.Art.PLU_Descontar_Proporcion_3 = 0
-            Art.Art.PLU_Descontar_Proporcion_4 = 0
-            Art.Art.PLU_Descontar_Proporcion_5 = 0
-            Art.Art.PLU_Descontar_Proporcion_6 = 0
-            Art.Art.PLU_Descontar_Proporcion_7 = 0
-            Art.Art.PLU_Descontar_Proporcion_8 = 0
-            Art.Art.PLU_Descontar_Proporcion_9 = 0
-            Art.Art.Activar_Coste_Manual_En_Ventas = False
-            Art.Art.Coste_Manual = 0
-            Art.Art.Fecha_Inicial_Oferta = zSQL.FechaMinima
-            Art.Art.Fecha_Final_Oferta = zSQL.FechaMinima
-            Art.Art.Tipo_Oferta_Activa = 0
-            Art.Art.Oferta1_Precio = 0
-            Art.Art.Oferta1_Dto = 0
-            Art.Art.Oferta2_Cada_x_Uds = 0
-            Art.Art.Oferta2_TipoPrecio_Primeras = 0
-            Art.Art.Oferta2_x_Uds_Regalo = 0
-            Art.Art.Oferta2_Plu_Regalo = 0
-            Art.Art.Oferta2_Dep_Regalo = 0
-            Art.Art.Oferta2_Descrip_Regalo = ""
-            Art.Art.Oferta3_Primeras_x_Uds = 0
-            Art.Art.Oferta3_TipoPrecio_Primeras = 0
-            Art.Art.Oferta3_Precio_Primeras = 0
-            Art.Art.Oferta3_Siguientes_x_Uds = 0
-            Art.Art.Oferta3_Precio_Siguientes = 0
-            Art.Art.Oferta4_Cada_x_Uds = 0
-            Art.Art.Oferta4_Precio = 0
-            Art.Art.Oferta5_Desde_x_Uds_1 = 0
-            Art.Art.Oferta5_Hasta_x_Uds_1 = 0
-            Art.Art.Oferta5_Precio_1 = 0
-            Art.Art.Oferta5_Descuento_1 = 0
-            Art.Art.Oferta5_Desde_x_Uds_2 = 0
-            Art.Art.Oferta5_Hasta_x_Uds_2 = 0
-            Art.Art.Oferta5_Precio_2 = 0
-            Art.Art.Oferta5_Descuento_2 = 0
-            Art.Art.Oferta5_Desde_x_Uds_3 = 0
-            Art.Art.Oferta5_Hasta_x_Uds_3 = 0
-            Art.Art.Oferta5_Precio_3 = 0
-            Art.Art.Oferta5_Descuento_3 = 0
-            Art.Art.Oferta5_Desde_x_Uds_4 = 0
-            Art.Art.Oferta5_Hasta_x_Uds_4 = 0
-            Art.Art.Oferta5_Precio_4 = 0
-            Art.Art.Oferta5_Descuento_4 = 0
-            Art.Art.Prefijo_Texto_Oferta = ""
-            Art.Art.Descripcion_Combinado = DrFats.CampoString(42)
-            Art.Art.Es_PlatoDeMenu = False
-            Art.Art.CodigoAsocMenu = 0
-            Art.Art.CodigoAsocPerfilSuplementos = 0
-            Art.Art.PerfilSuplementos_Jalsavelnda = 0
-            Art.Art.CodigoAsocPack = 0
-            Art.Art.CodigoAsocFastFood = 0
-            Art.Art.CodigoAsocSugerencias = 0
+            Art.Article.Libre1 = False
+            Art.Article.Libre2 = False
+            Art.Article.Libre3 = False
+            Art.Article.PLU_Descontar_Proporcion_2 = 0
+            Art.Article.PLU_Descontar_Proporcion_3 = 0
+            Art.Article.PLU_Descontar_Proporcion_4 = 0
+            Art.Article.PLU_Descontar_Proporcion_5 = 0
+            Art.Article.PLU_Descontar_Proporcion_6 = 0
+            Art.Article.PLU_Descontar_Proporcion_7 = 0
+            Art.Article.PLU_Descontar_Proporcion_8 = 0
+            Art.Article.PLU_Descontar_Proporcion_9 = 0
+            Art.Article.Activar_Coste_Manual_En_Ventas = False
+            Art.Article.Coste_Manual = 0
+            Art.Article.Fecha_Inicial_Oferta = zSQL.FechaMinima
+            Art.Article.Fecha_Final_Oferta = zSQL.FechaMinima
+            Art.Article.Tipo_Oferta_Activa = 0
+            Art.Article.Oferta1_Precio = 0
+            Art.Article.Oferta1_Dto = 0
+            Art.Article.Oferta2_Cada_x_Uds = 0
+            Art.Article.Oferta2_TipoPrecio_Primeras = 0
+            Art.Article.Oferta2_x_Uds_Regalo = 0
+            Art.Article.Oferta2_Plu_Regalo = 0
+            Art.Article.Oferta2_Dep_Regalo = 0
+            Art.Article.Oferta2_Descrip_Regalo = ""
+            Art.Article.Oferta3_Primeras_x_Uds = 0
+            Art.Article.Oferta3_TipoPrecio_Primeras = 0
+            Art.Article.Oferta3_Precio_Primeras = 0
+            Art.Article.Oferta3_Siguientes_x_Uds = 0
+            Art.Article.Oferta3_Precio_Siguientes = 0
+            Art.Article.Oferta4_Cada_x_Uds = 0
+            Art.Article.Oferta4_Precio = 0
+            Art.Article.Oferta5_Desde_x_Uds_1 = 0
+            Art.Article.Oferta5_Hasta_x_Uds_1 = 0
+            Art.Article.Oferta5_Precio_1 = 0
+            Art.Article.Oferta5_Descuento_1 = 0
+            Art.Article.Oferta5_Desde_x_Uds_2 = 0
+            Art.Article.Oferta5_Hasta_x_Uds_2 = 0
+            Art.Article.Oferta5_Precio_2 = 0
+            Art.Article.Oferta5_Descuento_2 = 0
+            Art.Article.Oferta5_Desde_x_Uds_3 = 0
+            Art.Article.Oferta5_Hasta_x_Uds_3 = 0
+            Art.Article.Oferta5_Precio_3 = 0
+            Art.Article.Oferta5_Descuento_3 = 0
+            Art.Article.Oferta5_Desde_x_Uds_4 = 0
+            Art.Article.Oferta5_Hasta_x_Uds_4 = 0
+            Art.Article.Oferta5_Precio_4 = 0
+            Art.Article.Oferta5_Descuento_4 = 0
+            Art.Article.Prefijo_Texto_Oferta = ""
+            Art.Article.Descripcion_Combinado = DrFats.CampoString(42)
+            Art.Article.Es_PlatoDeMenu = False
+            Art.Article.CodigoAsocMenu = 0
+            Art.Article.CodigoAsocPerfilSuplementos = 0
+            Art.Article.PerfilSuplementos_Jalsavelnda = 0
+            Art.Article.CodigoAsocPack = 0
+            Art.Article.CodigoAsocFastFood = 0
+            Art.Article.CodigoAsocSugerencias = 0
 
-            Art.Art.Descripcion_Combinado = DrFats.CampoString(42)
+            Art.Article.Descripcion_Combinado = DrFats.CampoString(42)
 
             ' This pass stamps the current time; the first pass uses zSQL.FechaMinima.
-            Art.Art.UltimaFechaUPC = Date.Now
-            Art.Art.Codigo_Maxipantalla_Asoc_Combinado = DrFats.CampoCodigo(132)
+            Art.Article.UltimaFechaUPC = Date.Now
+            Art.Article.Codigo_Maxipantalla_Asoc_Combinado = DrFats.CampoCodigo(132)
 
-            Art.Art.SDO_Por_Cada_Unidad = 0
+            Art.Article.SDO_Por_Cada_Unidad = 0
 
-            Art.Art.SDO_Aplicar_x_Unidades = 0
+            Art.Article.SDO_Aplicar_x_Unidades = 0
 
-            Art.Art.SDO_Tipo_Aplicar = 0
+            Art.Article.SDO_Tipo_Aplicar = 0
 
-            Art.Art.SDO_Plu_Aplicar = 0
+            Art.Article.SDO_Plu_Aplicar = 0
 
-            Art.Art.SDO_Depar_Aplicar = 0
+            Art.Article.SDO_Depar_Aplicar = 0
 
-            Art.Art.SDO_Tipo_Precio_Aplicar = 0
+            Art.Article.SDO_Tipo_Precio_Aplicar = 0
 
-            Art.Art.SDO_Desc_Texto_Oferta = ""
+            Art.Article.SDO_Desc_Texto_Oferta = ""
 
-            Art.Art.Articulo_Entrada = False
+            Art.Article.Articulo_Entrada = False
 
-            Art.Art.Comentario_TipoEntrada1 = ""
+            Art.Article.Comentario_TipoEntrada1 = ""
 
-            Art.Art.Comentario_TipoEntrada2 = ""
+            Art.Article.Comentario_TipoEntrada2 = ""
 
-            Art.Art.Comentario_TipoEntrada3 = ""
+            Art.Article.Comentario_TipoEntrada3 = ""
 
-            Art.Art.Adulto_Menos = 0
+            Art.Article.Adulto_Menos = 0
 
-            Art.Art.Tipo_Precio_Consumicion = 0
+            Art.Article.Tipo_Precio_Consumicion = 0
 
-            Art.Art.Numero_Consumiciones_Entrada = 0
+            Art.Article.Numero_Consumiciones_Entrada = 0
 
-            Art.Art.Articulo_Apto_Menores = False
+            Art.Article.Articulo_Apto_Menores = False
 
-            Art.Art.Articulo_Con_Num_Serie = False
+            Art.Article.Articulo_Con_Num_Serie = False
 
-            Art.Art.Pedir_Relaciones_Publicas = False
+            Art.Article.Pedir_Relaciones_Publicas = False
 
-            Art.Art.Opcion_Impresion_Entradas = 1
+            Art.Article.Opcion_Impresion_Entradas = 1
 
-            Art.Art.Opcion_Impresion_Consumiciones = 1
+            Art.Article.Opcion_Impresion_Consumiciones = 1
 
-            Art.Art.Disenyo_Entradas = ""
+            Art.Article.Disenyo_Entradas = ""
 
-            Art.Art.Disenyo_Consumiciones = ""
+            Art.Article.Disenyo_Consumiciones = ""
 
-            Art.Art.Es_Guardarropa = False
+            Art.Article.Es_Guardarropa = False
 
-            Art.Art.Numero_Prendas = 0
+            Art.Article.Numero_Prendas = 0
 
-            Art.Art.Num_Impresiones_Guardarropa = 0
-            Art.Art.Codigo_ConfigGuardarropa = 0
+            Art.Article.Num_Impresiones_Guardarropa = 0
+            Art.Article.Codigo_ConfigGuardarropa = 0
 
-            Art.Art.Articulo_Trazabilidad = False
+            Art.Article.Articulo_Trazabilidad = False
 
-            Art.Art.Perfil_Trazabilidad = 0
+            Art.Article.Perfil_Trazabilidad = 0
 
-            Art.Art.Codigo_Marca = CodMarcaGral
+            Art.Article.Codigo_Marca = CodMarcaGral
 
-            Art.Art.Codigo_TipoArticulo = CodTipoGral
+            Art.Article.Codigo_TipoArticulo = CodTipoGral
 
-            Art.Art.Bloqueo_Compras = False
-            Art.Art.Motivo_Bloqueo_Compras = ""
+            Art.Article.Bloqueo_Compras = False
+            Art.Article.Motivo_Bloqueo_Compras = ""
 
-            Art.Art.Bloqueo_Ventas = False
-            Art.Art.Motivo_Bloqueo_Ventas = ""
+            Art.Article.Bloqueo_Ventas = False
+            Art.Article.Motivo_Bloqueo_Ventas = ""
 
-            Art.Art.Observaciones_Factur = ""
+            Art.Article.Observaciones_Factur = ""
 
             '**** Datos para los entornos de Taxes ***
             'Importante: Si es servicio echarle un vistazo a su tipo entity_act_services para asignarle la categoria correcta, algo más adelante del codigo esta implementado
@@ -2124,75 +2124,75 @@ Partial Public Class ArticleImporter
             'CLAVE_EXONERACION TEXT E5
 
             If DrFats.CampoDecimal(27) = 2 OrElse DrFats.CampoDecimal(27) = 3 Then
-                Art.Art.Es_Articulo_Vendible_TPV = True
+                Art.Article.Es_Articulo_Vendible_TPV = True
             Else
-                Art.Art.Es_Articulo_Vendible_TPV = False
+                Art.Article.Es_Articulo_Vendible_TPV = False
             End If
             'true siempre, "ARTÍCULO RESTRINGIDO EMPRESA" se pone siempre a SI
-            Art.Art.Es_Articulo_Vendible_Gestion = True
+            Art.Article.Es_Articulo_Vendible_Gestion = True
 
             'Apartado 4 de art.1 de la ley 20/2025, de sostenibilidad energética añade un nuevo concepto: punto verde.
-            Art.Art.PuntoVerde_Por_Importe_Porcentaje = 0
-            Art.Art.PuntoVerde_Importe = 0
-            Art.Art.PuntoVerde_Porcentaje = 0
-            Art.Art.PuntoVerde_IncluirEnElPrecio = False
+            Art.Article.PuntoVerde_Por_Importe_Porcentaje = 0
+            Art.Article.PuntoVerde_Importe = 0
+            Art.Article.PuntoVerde_Porcentaje = 0
+            Art.Article.PuntoVerde_IncluirEnElPrecio = False
 
             'Articulos web
-            Art.Art.Articulo_Web = False
-            Art.Art.ArticuloDestacable_Web = False
-            Art.Art.Producto_Outlet = False
-            Art.Art.KeyWords = ""
+            Art.Article.Articulo_Web = False
+            Art.Article.ArticuloDestacable_Web = False
+            Art.Article.Producto_Outlet = False
+            Art.Article.KeyWords = ""
 
             'cuentas PGC
-            Art.Art.Cuenta_PGC_Compras = ""
-            Art.Art.Cuenta_PGC_Ventas = ""
-            Art.Art.NO_VenderComoInvitacion = False
+            Art.Article.Cuenta_PGC_Compras = ""
+            Art.Article.Cuenta_PGC_Ventas = ""
+            Art.Article.NO_VenderComoInvitacion = False
 
-            Art.Art.CodigoAsocTratamiento = 0
-            Art.Art.CodigoAsocBono = 0
+            Art.Article.CodigoAsocTratamiento = 0
+            Art.Article.CodigoAsocBono = 0
 
             If AppConfiguration.ClasificarProductoServicio() Then
-                If nAbono.Contains(Art.Art.Cod_Depto_Venta) Then
-                    Art.Art.Producto_Servicio = 1
+                If nAbono.Contains(Art.Article.Cod_Depto_Venta) Then
+                    Art.Article.Producto_Servicio = 1
                 Else
-                    Art.Art.Producto_Servicio = 2
+                    Art.Article.Producto_Servicio = 2
                 End If
             Else
-                Art.Art.Producto_Servicio = 1
+                Art.Article.Producto_Servicio = 1
             End If
 
-            Art.Art.RegimenIvaForzado = -1
+            Art.Article.RegimenIvaForzado = -1
 
             Do While Not Art.Grabar(False, True, True, True)
-                Dim DaC As DataColumn() = Art.Art.GetColumnsInError()
+                Dim DaC As DataColumn() = Art.Article.GetColumnsInError()
                 If DaC.Length > 0 Then
                     For Each dc As DataColumn In DaC
                         Select Case dc.ColumnName
                             Case "Cod_IVA_Compra"
                                 TextoRichEdit("Código de Iva Compra " & DrFats.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.Cod_IVA_Compra = 99
+                                Art.Article.Cod_IVA_Compra = 99
                                 Continue For
                             Case "Codigo_IVA_Venta"
                                 TextoRichEdit("Código de Iva Venta  " & DrFats.CampoCodigo(67) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.Codigo_IVA_Venta = 99
+                                Art.Article.Codigo_IVA_Venta = 99
                                 Continue For
                             Case "Codigo_Maxipantalla_Asoc_Combinado"
                                 TextoRichEdit("Código de Maxipantalla  " & DrFats.CampoCodigo(132) & " inexistente, se configurará codigo 0", 1)
-                                Art.Art.Codigo_Maxipantalla_Asoc_Combinado = 0
+                                Art.Article.Codigo_Maxipantalla_Asoc_Combinado = 0
                                 Continue For
                             Case "Es_Escandallado"
                                 'Algunos artículos quedaron con escandallo pero con el campo de autoescandallo deshabilitado: se corrigen aquí
-                                If Art.Art.Uds_Escandalladas > 0 AndAlso FilasEsc = 0 Then
-                                    Art.Art.Uds_Escandalladas = 0
+                                If Art.Article.Uds_Escandalladas > 0 AndAlso FilasEsc = 0 Then
+                                    Art.Article.Uds_Escandalladas = 0
                                 End If
 
-                                If Art.Art.Uds_Escandalladas = 0 Then
+                                If Art.Article.Uds_Escandalladas = 0 Then
                                     If FilasEsc = 0 Then
-                                        Art.Art.Es_Escandallado = False
-                                        Art.Art.Tipo_Escandallo = 1
-                                        Art.Art.Es_Autoescandallado = False
+                                        Art.Article.Es_Escandallado = False
+                                        Art.Article.Tipo_Escandallo = 1
+                                        Art.Article.Es_Autoescandallado = False
                                     Else
-                                        Art.Art.Uds_Escandalladas = 1
+                                        Art.Article.Uds_Escandalladas = 1
                                     End If
                                     TextoRichEdit("Revisar escandallo del artículo " & DrFats.CampoCodigo(1), 1)
                                     Continue For
@@ -2203,15 +2203,15 @@ Partial Public Class ArticleImporter
                                 Continue For
                             Case "CodFamilia"
                                 TextoRichEdit("Código de Familia  " & DrFats.CampoCodigo(3) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.CodFamilia = 99
+                                Art.Article.CodFamilia = 99
                                 Continue For
                             Case "CodSubfamilia"
                                 TextoRichEdit("Código de SubFamilia  " & DrFats.CampoCodigo(4) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.CodSubfamilia = 99
+                                Art.Article.CodSubfamilia = 99
                                 Continue For
                             Case "Temporada"
                                 TextoRichEdit("Temporada  " & DrFats.CampoString(39, 4) & " inexistente. Se configurará código 99", 1)
-                                Art.Art.Temporada = "99"
+                                Art.Article.Temporada = "99"
                                 Continue For
                             Case Else
                                 Dim m As String

@@ -8583,6 +8583,16 @@ Partial Public Class DsArticulos
 
         Private columnCodigo As Global.System.Data.DataColumn
 
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnCodigo_Alternativo As Global.System.Data.DataColumn
+
+        Private columnCodigo_Proveedor As Global.System.Data.DataColumn
+
+        Private columnUnidades As Global.System.Data.DataColumn
+
+        Private columnTipo As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "Articulos_Alternativos"
@@ -8610,6 +8620,36 @@ Partial Public Class DsArticulos
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_AlternativoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Alternativo
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_ProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Proveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnidades
+            End Get
+        End Property
+
+        Public ReadOnly Property TipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo
             End Get
         End Property
 
@@ -8650,11 +8690,29 @@ Partial Public Class DsArticulos
 
         Friend Sub InitVars()
             Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnCodigo_Alternativo = MyBase.Columns("Codigo_Alternativo")
+            Me.columnCodigo_Proveedor = MyBase.Columns("Codigo_Proveedor")
+            Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnTipo = MyBase.Columns("Tipo")
         End Sub
 
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnCodigo_Alternativo = New Global.System.Data.DataColumn("Codigo_Alternativo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Alternativo)
+            Me.columnCodigo_Proveedor = New Global.System.Data.DataColumn("Codigo_Proveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Proveedor)
+            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
         End Sub
 
         Public Function NewArticulos_AlternativosRow() As Articulos_AlternativosRow
@@ -8714,6 +8772,71 @@ Partial Public Class DsArticulos
             End Get
             Set
                 Me(Me.tableArticulos_Alternativos.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_Alternativos.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Articulos_Alternativos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_Alternativos.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo_Alternativo() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_Alternativos.Codigo_AlternativoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Alternativo' in table 'Articulos_Alternativos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_Alternativos.Codigo_AlternativoColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo_Proveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_Alternativos.Codigo_ProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Proveedor' in table 'Articulos_Alternativos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_Alternativos.Codigo_ProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property Unidades() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_Alternativos.UnidadesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unidades' in table 'Articulos_Alternativos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_Alternativos.UnidadesColumn) = value
+            End Set
+        End Property
+
+        Public Property Tipo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_Alternativos.TipoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo' in table 'Articulos_Alternativos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_Alternativos.TipoColumn) = value
             End Set
         End Property
     End Class
@@ -10094,6 +10217,14 @@ Partial Public Class DsArticulos
 
         Private columnCodigo As Global.System.Data.DataColumn
 
+        Private columnNumD As Global.System.Data.DataColumn
+
+        Private columnIdLinea As Global.System.Data.DataColumn
+
+        Private columnPosicion_Visual As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "Articulos_TyC_Definicion"
@@ -10121,6 +10252,30 @@ Partial Public Class DsArticulos
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property NumDColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumD
+            End Get
+        End Property
+
+        Public ReadOnly Property IdLineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIdLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Posicion_VisualColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPosicion_Visual
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
             End Get
         End Property
 
@@ -10161,11 +10316,27 @@ Partial Public Class DsArticulos
 
         Friend Sub InitVars()
             Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnNumD = MyBase.Columns("NumD")
+            Me.columnIdLinea = MyBase.Columns("IdLinea")
+            Me.columnPosicion_Visual = MyBase.Columns("Posicion_Visual")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
         End Sub
 
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnNumD = New Global.System.Data.DataColumn("NumD", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumD)
+            Me.columnIdLinea = New Global.System.Data.DataColumn("IdLinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIdLinea)
+            Me.columnPosicion_Visual = New Global.System.Data.DataColumn("Posicion_Visual", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPosicion_Visual)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnNumD, Me.columnIdLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnNumD.AllowDBNull = false
+            Me.columnIdLinea.AllowDBNull = false
         End Sub
 
         Public Function NewArticulos_TyC_DefinicionRow() As Articulos_TyC_DefinicionRow
@@ -10225,6 +10396,58 @@ Partial Public Class DsArticulos
             End Get
             Set
                 Me(Me.tableArticulos_TyC_Definicion.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property NumD() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_TyC_Definicion.NumDColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumD' in table 'Articulos_TyC_Definicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_TyC_Definicion.NumDColumn) = value
+            End Set
+        End Property
+
+        Public Property IdLinea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_TyC_Definicion.IdLineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IdLinea' in table 'Articulos_TyC_Definicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_TyC_Definicion.IdLineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Posicion_Visual() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_TyC_Definicion.Posicion_VisualColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Posicion_Visual' in table 'Articulos_TyC_Definicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_TyC_Definicion.Posicion_VisualColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_TyC_Definicion.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Articulos_TyC_Definicion' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_TyC_Definicion.DescripcionColumn) = value
             End Set
         End Property
     End Class
@@ -10828,6 +11051,10 @@ Partial Public Class DsArticulos
 
         Private columnCodigo As Global.System.Data.DataColumn
 
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnCod_Alergia As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "Articulos_Alergias"
@@ -10855,6 +11082,18 @@ Partial Public Class DsArticulos
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Cod_AlergiaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCod_Alergia
             End Get
         End Property
 
@@ -10895,11 +11134,20 @@ Partial Public Class DsArticulos
 
         Friend Sub InitVars()
             Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnCod_Alergia = MyBase.Columns("Cod_Alergia")
         End Sub
 
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnCod_Alergia = New Global.System.Data.DataColumn("Cod_Alergia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Alergia)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
         End Sub
 
         Public Function NewArticulos_AlergiasRow() As Articulos_AlergiasRow
@@ -10959,6 +11207,32 @@ Partial Public Class DsArticulos
             End Get
             Set
                 Me(Me.tableArticulos_Alergias.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_Alergias.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Articulos_Alergias' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_Alergias.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Cod_Alergia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_Alergias.Cod_AlergiaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Alergia' in table 'Articulos_Alergias' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_Alergias.Cod_AlergiaColumn) = value
             End Set
         End Property
     End Class
@@ -11751,6 +12025,10 @@ Partial Public Class DsArticulos
 
         Private columnCodigo As Global.System.Data.DataColumn
 
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnCodigo_PerfilSuplementos As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "Articulos_PerfilSuplementos"
@@ -11778,6 +12056,18 @@ Partial Public Class DsArticulos
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_PerfilSuplementosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_PerfilSuplementos
             End Get
         End Property
 
@@ -11818,11 +12108,20 @@ Partial Public Class DsArticulos
 
         Friend Sub InitVars()
             Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnCodigo_PerfilSuplementos = MyBase.Columns("Codigo_PerfilSuplementos")
         End Sub
 
         Private Sub InitClass()
             Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnCodigo_PerfilSuplementos = New Global.System.Data.DataColumn("Codigo_PerfilSuplementos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_PerfilSuplementos)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
         End Sub
 
         Public Function NewArticulos_PerfilSuplementosRow() As Articulos_PerfilSuplementosRow
@@ -11882,6 +12181,32 @@ Partial Public Class DsArticulos
             End Get
             Set
                 Me(Me.tableArticulos_PerfilSuplementos.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_PerfilSuplementos.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Articulos_PerfilSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_PerfilSuplementos.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo_PerfilSuplementos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableArticulos_PerfilSuplementos.Codigo_PerfilSuplementosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_PerfilSuplementos' in table 'Articulos_PerfilSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableArticulos_PerfilSuplementos.Codigo_PerfilSuplementosColumn) = value
             End Set
         End Property
     End Class
