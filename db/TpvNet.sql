@@ -4896,6 +4896,16 @@ CREATE TABLE [dbo].[Informes_Automaticos] (
 )
 GO
 
+CREATE TABLE [dbo].[Iva] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Iva] decimal(5, 2) NULL,
+    [Recargo] decimal(5, 2) NULL,
+    [ExternalId] varchar(255) NULL,
+    [ExencionIVA] decimal(2, 0) NULL,
+    CONSTRAINT [PK_Iva] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Jalsavelnda_Mensajes] (
     [Codigo_Terminal] int NOT NULL,
     [Tipo] int NOT NULL,
@@ -5040,6 +5050,15 @@ CREATE TABLE [dbo].[Lotes_Traspasos_Lineas] (
     [Fecha_Trasp_Comunicaciones] datetime NULL,
     [Uds_Lote_Trazabilidad] decimal(14, 5) NULL,
     CONSTRAINT [PK_Lotes_Traspasos_Lineas] PRIMARY KEY ([Fecha], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[MaxiPantalla_Cabecera] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Ancho] decimal(3, 0) NULL,
+    [Tipo_Visualizacion] decimal(1, 0) NULL,
+    CONSTRAINT [PK_MaxiPantalla_Cabecera] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -5912,6 +5931,34 @@ CREATE TABLE [dbo].[Perfil_Listados_Lineas] (
     [Descripcion] varchar(255) NULL,
     [ID_Listado] decimal(5, 0) NULL,
     CONSTRAINT [PK_Perfil_Listados_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_Suplementos_Cabecera] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Descripcion_SyleNex] varchar(255) NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_Suplementos_Idiomas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Idioma] decimal(3, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Idiomas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_Suplementos_Lineas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NULL,
+    [Suplemento_Incluido] bit NULL,
+    [SumarPrecioAlAnyadir] bit NULL,
+    [RestarPrecioAlQuitar] bit NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Lineas] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
 
@@ -7415,6 +7462,14 @@ CREATE TABLE [dbo].[SubLineasAlbaran] (
     [Weblink] bit NULL,
     [Codigo_Iva] decimal(18, 2) NULL,
     CONSTRAINT [PK_SubLineasAlbaran] PRIMARY KEY ([Serie], [Numero], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Tarifas] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Observaciones] varchar(255) NULL,
+    CONSTRAINT [PK_Tarifas] PRIMARY KEY ([Codigo])
 )
 GO
 

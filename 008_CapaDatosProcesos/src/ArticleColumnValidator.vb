@@ -11,6 +11,56 @@ Imports Traducs.Traducs
 Partial Public Class ArticleColumnValidator
     Inherits CapaUtil.zMantenimiento
 
+    ' Typed view of the profile article held (Articulos_Perfil, keyed by Perfil and Linea).
+    Public ArticleRow As CapaDatos.DsArticulosPerfiles.Articulos_PerfilRow
+
+    ' Reads the PLUs that the proportions discount from; created on first use.
+    Private ArticuloMant As ArticuloMantenimiento
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsArticulosPerfiles.Articulos_PerfilDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        ArticleRow = dr
+    End Sub
+
+    ''' <summary>
+    ''' Runs the article checks, then the offer checks, for the changed column.
+    ''' </summary>
+    Protected Overrides Sub ValidarCampoCabecera(ByRef dc As DataColumn, ByRef dr As DataRow, ByRef ValorPropuesto As Object, ByRef cadError As String)
+        ValidateArticleColumn(dc, dr, ValorPropuesto, cadError)
+        ValidateOfferColumn(dc, dr, ValorPropuesto, cadError)
+    End Sub
+
+    Private Function TieneProporcionesActivas() As Boolean
+        Return ArticleRow.Activar_Proporcion_2 OrElse ArticleRow.Activar_Proporcion_3 OrElse ArticleRow.Activar_Proporcion_4 OrElse ArticleRow.Activar_Proporcion_5 OrElse
+               ArticleRow.Activar_Proporcion_6 OrElse ArticleRow.Activar_Proporcion_7 OrElse ArticleRow.Activar_Proporcion_8 OrElse ArticleRow.Activar_Proporcion_9
+    End Function
+
+    ''' <summary>
+    ''' The gift is circular when, in the same profile, the gift article has a type 2 offer that
+    ''' gives this article back.
+    ''' </summary>
+    Private Shared Function EsRegaloCircular(ByVal pRegalo As Decimal, ByVal pPerfil As Decimal, ByVal pCodigo As Decimal) As Boolean
+        Dim ftba_perfil As New zTableAdapter
+        Dim fParametros As New List(Of SqlParameter) From {New SqlParameter("@Perfil", pPerfil), New SqlParameter("@Regalo", pRegalo), New SqlParameter("@Codigo", pCodigo)}
+        Dim fResultado As Object = ftba_perfil.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Articulos_Perfil WHERE Perfil = @Perfil AND Cod_Articulo = @Regalo AND Tipo_Oferta_Activa = 2 AND Oferta2_Plu_Regalo = @Codigo", fParametros)
+        Return fResultado IsNot Nothing AndAlso Not IsDBNull(fResultado) AndAlso CInt(fResultado) > 0
+    End Function
+
+    ''' <summary>
+    ''' A gift department must be one of the profile's departments.
+    ''' </summary>
+    Private Shared Function DepartamentoRegaloNoValido(ByVal pDepartamento As Decimal, ByVal pPerfil As Decimal) As Boolean
+        If pDepartamento <= 0 Then Return False
+        Dim ftba_perfil As New zTableAdapter
+        Dim fParametros As New List(Of SqlParameter) From {New SqlParameter("@Perfil", pPerfil), New SqlParameter("@Departamento", pDepartamento)}
+        Dim fResultado As Object = ftba_perfil.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Departamentos_Perfiles WHERE Perfil = @Perfil AND Cod_Departamento = @Departamento", fParametros)
+        Return fResultado Is Nothing OrElse IsDBNull(fResultado) OrElse CInt(fResultado) = 0
+    End Function
+
 #Region "Validacion"
 
     ''' <summary>
@@ -24,7 +74,7 @@ Partial Public Class ArticleColumnValidator
         If columna.ColumnName = "Impresoras_Aux" Then
             ' Only the printers column triggers this check. A False result from ValidatePrinters
             ' sets message 16085 in MsgError.
-            If (ResponseParser.Instance().ValidatePrinters(ArticleRow.Impresoras_Aux.ToString)) = False Then
+            If (ResponseParser.Instancia().ImpresoraValida(ArticleRow.Impresoras_Aux.ToString)) = False Then
                 MsgError = Traduc(16085)
             End If
         End If
@@ -476,7 +526,7 @@ Partial Public Class ArticleColumnValidator
         If bAux AndAlso ArticleRow.Tipo_Asociacion_Combinado = 2 AndAlso DepartmentLookup.GetName(ArticleRow.Depto_Asoc_Combinado, True) = "" Then ActivaError("")
 
         bAux = PuedoValidar(row, columna, Traduc(5810), "Tipo_Asociacion_Combinado", "Maxipantalla_Asoc_Combinado")
-        If bAux AndAlso ArticleRow.Tipo_Asociacion_Combinado = 3 AndAlso MaxiPantallas.GetName(ArticleRow.Maxipantalla_Asoc_Combinado, True) = "" Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Asociacion_Combinado = 3 AndAlso MaxiPantallas.ObtenerDescripcion(ArticleRow.Maxipantalla_Asoc_Combinado, True) = "" Then ActivaError("")
 
     End Sub
 
@@ -511,12 +561,12 @@ Partial Public Class ArticleColumnValidator
         If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo = ArticleRow.Cod_Articulo Then ActivaError("")
 
         bAux = PuedoValidar(row, columna, Traduc(5768), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo")
-        ' The gift item goes through two proportional tests: this one also passes the article's
-        ' Perfil and code, and a later one passes the gift item alone.
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso IsProportional(ArticleRow.Oferta2_Plu_Regalo, ArticleRow.Perfil, ArticleRow.Cod_Articulo) Then ActivaError("")
+        ' The gift item is tested twice: here for a gift that comes back within the article's
+        ' Perfil, and later alone for being sellable.
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso EsRegaloCircular(ArticleRow.Oferta2_Plu_Regalo, ArticleRow.Perfil, ArticleRow.Cod_Articulo) Then ActivaError("")
 
         bAux = PuedoValidar(row, columna, Traduc(21008), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso IsInvalidGiftDepartment(ArticleRow.Oferta2_Dep_Regalo, ArticleRow.Perfil) Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso DepartamentoRegaloNoValido(ArticleRow.Oferta2_Dep_Regalo, ArticleRow.Perfil) Then ActivaError("")
 
         bAux = PuedoValidar(row, columna, Traduc(21009), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo", "Oferta2_Dep_Regalo")
         ' A gift offer names either a gift item or a gift department, not both. Both at zero is
@@ -533,7 +583,7 @@ Partial Public Class ArticleColumnValidator
             ' Type 1 with only a discount (price 0) is allowed on a proportional article. Any
             ' offer type above 1, or type 1 with a price, is rejected.
             If ArticleRow.Tipo_Oferta_Activa > 1 OrElse (ArticleRow.Tipo_Oferta_Activa = 1 AndAlso ArticleRow.Oferta1_Precio > 0) Then
-                If IsProportional() Then ActivaError("")
+                If TieneProporcionesActivas() Then ActivaError("")
 
             End If
         End If
@@ -565,7 +615,7 @@ Partial Public Class ArticleColumnValidator
         ' A gift item of 0 means none and skips the lookup. This check and the ones down to the
         ' EAN128 check test the gift item with the same helpers that the type 3 and above checks
         ' apply to the article itself.
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso IsProportional(ArticleRow.Oferta2_Plu_Regalo) Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Plu_Regalo <> 0 AndAlso ArticuloMantenimiento.RegaloNoVendible(ArticleRow.Oferta2_Plu_Regalo) Then ActivaError("")
 
         '10. Oferta Regalo: no se puede regalar un articulo balanza
         bAux = PuedoValidar(row, columna, Traduc(5774), "Tipo_Oferta_Activa", "Oferta2_Plu_Regalo")
@@ -591,7 +641,7 @@ Partial Public Class ArticleColumnValidator
         bAux = PuedoValidar(row, columna, Traduc(21010), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")
         ' This check and the five after it pass Oferta2_Dep_Regalo, the gift department value, to
         ' the helper, not Oferta2_Plu_Regalo. A department of 0 skips all six.
-        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso IsScaleWithExpiry(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
+        If bAux AndAlso ArticleRow.Tipo_Oferta_Activa = 2 AndAlso ArticleRow.Oferta2_Dep_Regalo <> 0 AndAlso ArticuloMantenimiento.DepartamentoRegaloConMenus(ArticleRow.Oferta2_Dep_Regalo) Then ActivaError("")
 
         '15. Oferta Regalo: no se puede regalar un articulo Regalo Balanza con Fecha Caducidad
         bAux = PuedoValidar(row, columna, Traduc(21011), "Tipo_Oferta_Activa", "Oferta2_Dep_Regalo")

@@ -54,11 +54,11 @@ Partial Public Class ArticleImporter2
         Dim supplierAdapter As New CapaUtil.zTableAdapter
 
         Dim warehouses As New CapaDatos_Stocks.DsAlmacenes.AlmacenesDataTable ' Almacenes del sistema
-        Dim ivas As New VatDataSet.IvaDataTable ' Ivas del sistema
+        Dim ivas As New CapaDatos.DsIva.IvaDataTable ' Ivas del sistema
         Dim suppliers As New CapaDatos_Stocks.DsProveedores.ProveedoresDataTable ' Proveedores
 
         Dim lastIvaCode As Decimal
-        Dim ivaRow As VatDataSet.IvaRow
+        Dim ivaRow As CapaDatos.DsIva.IvaRow
         Dim ivaMaint As New TaxCalculator
         Dim warehouseMaint As New WarehouseLookup
         Dim warehouseRow As CapaDatos_Stocks.DsAlmacenes.AlmacenesRow
@@ -535,7 +535,7 @@ Partial Public Class ArticleImporter2
                                 ' Crear IVA
                                 lastIvaCode = lastIvaCode + 1
                                 ivaMaint.Nuevo(lastIvaCode)
-                                ivaMaint.Registro.Iva = ivaPercent
+                                ivaMaint.Cabecera.Iva = ivaPercent
                                 ivaMaint.RellenaNulosCabecera()
                                 If ivaMaint.Grabar(False, True, True, True) Then
                                     ivaRow = ivas.NewIvaRow

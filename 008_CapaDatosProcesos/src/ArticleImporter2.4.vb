@@ -68,7 +68,7 @@ Partial Public Class ArticleImporter2
         Dim TRepr As New CapaDatos_Gestion.DsRepresentantes.RepresentantesDataTable
         Dim TZonas As New CapaDatos_Gestion.DsZonasFacturacion.Zonas_FacturacionDataTable
 
-        Dim TRIVA As New VatDataSet.IvaDataTable
+        Dim TRIVA As New DsIva.IvaDataTable
         Dim TMMT As New CapaDatos_Gestion.DsTarifas.TarifasDataTable
         Dim tapTiposClientes As New zTableAdapter
         Dim TTCs As New CapaDatos_Gestion.DsTiposClientes.Tipos_ClientesDataTable

@@ -295,21 +295,21 @@ Partial Public Class ArticleImporter2
                 If existe = False Or (existe = True And sobreProveedores = True) Then
                     If existe = False Then
                         btProveedores.Nuevo(codprov)
-                        btProveedores.dtProv.Nombre = campos(1)
-                        btProveedores.dtProv.Direccion = campos(2)
-                        btProveedores.dtProv.Codigo_Postal = campos(3)
-                        btProveedores.dtProv.Poblacion = campos(4)
-                        btProveedores.dtProv.Provincia = campos(5)
-                        btProveedores.dtProv.Nif = campos(6)
-                        btProveedores.dtProv.Telefono = campos(7)
-                        btProveedores.dtProv.Fax = campos(8)
-                        btProveedores.dtProv.E_Mail = campos(9)
-                        btProveedores.dtProv.Dto_Factura = dto
-                        btProveedores.dtProv.Forma_Pago = fp
+                        btProveedores.Cabecera.Nombre = campos(1)
+                        btProveedores.Cabecera.Direccion = campos(2)
+                        btProveedores.Cabecera.Codigo_Postal = campos(3)
+                        btProveedores.Cabecera.Poblacion = campos(4)
+                        btProveedores.Cabecera.Provincia = campos(5)
+                        btProveedores.Cabecera.Nif = campos(6)
+                        btProveedores.Cabecera.Telefono = campos(7)
+                        btProveedores.Cabecera.Fax = campos(8)
+                        btProveedores.Cabecera.E_Mail = campos(9)
+                        btProveedores.Cabecera.Dto_Factura = dto
+                        btProveedores.Cabecera.Forma_Pago = fp
                         If campos(12) = "S" Then
-                            btProveedores.dtProv.Recargo_Equivalencia = True
+                            btProveedores.Cabecera.Recargo_Equivalencia = True
                         Else
-                            btProveedores.dtProv.Recargo_Equivalencia = False
+                            btProveedores.Cabecera.Recargo_Equivalencia = False
                         End If
                         ' Only new records pass through RellenaNulosCabecera; an existing record
                         ' read below does not.
@@ -333,21 +333,21 @@ Partial Public Class ArticleImporter2
                         ' All imported fields are overwritten. Columns that are not in the file
                         ' keep the values Leer loaded.
                         btProveedores.Leer(codprov)
-                        btProveedores.dtProv.Nombre = campos(1)
-                        btProveedores.dtProv.Direccion = campos(2)
-                        btProveedores.dtProv.Codigo_Postal = campos(3)
-                        btProveedores.dtProv.Poblacion = campos(4)
-                        btProveedores.dtProv.Provincia = campos(5)
-                        btProveedores.dtProv.Nif = campos(6)
-                        btProveedores.dtProv.Telefono = campos(7)
-                        btProveedores.dtProv.Fax = campos(8)
-                        btProveedores.dtProv.E_Mail = campos(9)
-                        btProveedores.dtProv.Dto_Factura = dto
-                        btProveedores.dtProv.Forma_Pago = fp
+                        btProveedores.Cabecera.Nombre = campos(1)
+                        btProveedores.Cabecera.Direccion = campos(2)
+                        btProveedores.Cabecera.Codigo_Postal = campos(3)
+                        btProveedores.Cabecera.Poblacion = campos(4)
+                        btProveedores.Cabecera.Provincia = campos(5)
+                        btProveedores.Cabecera.Nif = campos(6)
+                        btProveedores.Cabecera.Telefono = campos(7)
+                        btProveedores.Cabecera.Fax = campos(8)
+                        btProveedores.Cabecera.E_Mail = campos(9)
+                        btProveedores.Cabecera.Dto_Factura = dto
+                        btProveedores.Cabecera.Forma_Pago = fp
                         If campos(12) = "S" Then
-                            btProveedores.dtProv.Recargo_Equivalencia = True
+                            btProveedores.Cabecera.Recargo_Equivalencia = True
                         Else
-                            btProveedores.dtProv.Recargo_Equivalencia = False
+                            btProveedores.Cabecera.Recargo_Equivalencia = False
                         End If
                         errores = btProveedores.ListaErroresValidacion
                         If errores.Length > 0 Then

@@ -45,7 +45,7 @@ Partial Public Class ArticleImporter2
             Dim zzazTideDepartamentos As New CapaUtil.zTableAdapter
             Dim zzazTideTemporadas As New CapaUtil.zTableAdapter
             Dim zzazTideIdArticulos_TyC As New CapaUtil.zTableAdapter
-            Dim lIva As New VatDataSet.IvaDataTable
+            Dim lIva As New DsIva.IvaDataTable
             Dim lFamilias As New CapaDatos_Stocks.DsFamilias.FamiliasDataTable
             Dim lSubFamilias As New CapaDatos_Stocks.DsSubFamilias.SubFamiliasDataTable
             Dim lProveedores As New CapaDatos_Stocks.DsProveedores.ProveedoresDataTable
@@ -53,7 +53,7 @@ Partial Public Class ArticleImporter2
             Dim lTemporadas As New DsTemporadas.TemporadasDataTable
             Dim lIdArticulos_TyC_Definicion As New DsArticulos.Articulos_TyC_DefinicionDataTable
             Dim lIdArticulos_TyC As New DsArticulos.Articulos_TyCDataTable
-            Dim fIva As VatDataSet.IvaRow
+            Dim fIva As DsIva.IvaRow
             Dim fFamilias As CapaDatos_Stocks.DsFamilias.FamiliasRow
             Dim fSubFamilias As CapaDatos_Stocks.DsSubFamilias.SubFamiliasRow
             Dim fProveedores As CapaDatos_Stocks.DsProveedores.ProveedoresRow
@@ -753,7 +753,7 @@ Partial Public Class ArticleImporter2
                                         Continue For
                                     Else
                                         fGrabarIva.Nuevo(idNuevoIva)
-                                        fGrabarIva.FcdDatosGrabaBasicos.Iva = IVAC
+                                        fGrabarIva.Cabecera.Iva = IVAC
                                         fGrabarIva.RellenaNulosCabecera()
                                         If fGrabarIva.Grabar(False, True, True, True) Then
                                             fIva = lIva.NewIvaRow
@@ -808,7 +808,7 @@ Partial Public Class ArticleImporter2
                                         Continue For
                                     Else
                                         fGrabarIva.Nuevo(idOldIva)
-                                        fGrabarIva.FcdDatosGrabaBasicos.Iva = IVAV
+                                        fGrabarIva.Cabecera.Iva = IVAV
                                         fGrabarIva.RellenaNulosCabecera()
                                         If fGrabarIva.Grabar(False, True, True, True) Then
                                             fIva = lIva.NewIvaRow
@@ -930,8 +930,8 @@ Partial Public Class ArticleImporter2
                             If fProveedores Is Nothing And idProveedor > Decimal.Zero Then
                                 If CrearProveedor Then
                                     fGrabarProveedor.Nuevo(idProveedor)
-                                    fGrabarProveedor.FpDatosGrabaBasicos.Nombre = String.Format(Traducs.Traducs.Traduc(7666), idProveedor.ToString)
-                                    fGrabarProveedor.FpDatosGrabaBasicos.Forma_Pago = Decimal.One
+                                    fGrabarProveedor.Cabecera.Nombre = String.Format(Traducs.Traducs.Traduc(7666), idProveedor.ToString)
+                                    fGrabarProveedor.Cabecera.Forma_Pago = Decimal.One
                                     fGrabarProveedor.RellenaNulosCabecera()
                                     If fGrabarProveedor.Grabar(False, True, True, True) Then
                                         fProveedores = lProveedores.NewProveedoresRow

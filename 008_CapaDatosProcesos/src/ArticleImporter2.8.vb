@@ -10,9 +10,9 @@ Partial Public Class ArticleImporter2
         Dim itAL As New CapaUtil.zTableAdapter
         Dim itAI As New CapaUtil.zTableAdapter
         Dim dArticulos As New CapaDatos.DsArticulos.ArticulosDataTable
-        Dim dIVa As New VatDataSet.IvaDataTable
+        Dim dIVa As New CapaDatos.DsIva.IvaDataTable
         Dim qArticulo As CapaDatos.DsArticulos.ArticulosRow
-        Dim qIva As VatDataSet.IvaRow
+        Dim qIva As CapaDatos.DsIva.IvaRow
         Dim qDef As CapaDatos.DsArticulos.Articulos_TyC_DefinicionRow
         Dim qTyc As CapaDatos.DsArticulos.Articulos_TyCRow
 

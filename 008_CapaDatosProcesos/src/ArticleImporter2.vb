@@ -83,12 +83,12 @@ Partial Public Class ArticleImporter2
             Dim taSubFamilias As New CapaUtil.zTableAdapter
             Dim taProveedores As New CapaUtil.zTableAdapter
             Dim taDepartamentos As New CapaUtil.zTableAdapter
-            Dim tablaIva As New VatDataSet.IvaDataTable
+            Dim tablaIva As New DsIva.IvaDataTable
             Dim tablaFamilias As New CapaDatos_Stocks.DsFamilias.FamiliasDataTable
             Dim tablaSubFamilias As New CapaDatos_Stocks.DsSubFamilias.SubFamiliasDataTable
             Dim tablaProveedores As New CapaDatos_Stocks.DsProveedores.ProveedoresDataTable
             Dim tablaDepartamentos As New CapaDatos.DsDepartamentos.DepartamentosDataTable
-            Dim ivaRow As VatDataSet.IvaRow
+            Dim ivaRow As DsIva.IvaRow
             Dim departamentoRow As CapaDatos.DsDepartamentos.DepartamentosRow
             Dim familiaRow As CapaDatos_Stocks.DsFamilias.FamiliasRow
             Dim subfamiliaRow As CapaDatos_Stocks.DsSubFamilias.SubFamiliasRow

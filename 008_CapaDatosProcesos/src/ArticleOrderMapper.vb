@@ -34,7 +34,7 @@ Public Class ArticleOrderMapper
             ' A zero code means no associated maxiscreen, so the description stays empty and no
             ' lookup is made.
             If .Codigo_Maxipantalla_Asoc_Combinado <> 0 Then
-                Descripcion_Maxipantalla_Asociada = MaxiPantallas.Obtener_Descripcion_Maxipantalla(.Codigo_Maxipantalla_Asoc_Combinado, False)
+                Descripcion_Maxipantalla_Asociada = MaxiPantallas.ObtenerDescripcion(.Codigo_Maxipantalla_Asoc_Combinado, False)
             End If
             ' The percentage is looked up from Codigo_IVA_Venta, the same code sent as TAVCode
             ' below, so TAVCode and TAVPer always describe the same rate.

@@ -297,10 +297,10 @@ Partial Public Class ArticleSynchronizer
         Dim hayError_dto8 As Boolean = False
 
         Dim dtbDepart As New DsDepartamentos.DepartamentosDataTable
-        Dim dtbIva As New VatDataSet.IvaDataTable
+        Dim dtbIva As New DsIva.IvaDataTable
         Dim dtbPerfTerm As New DsPerfilesArticulos.Perfiles_TerminalDataTable
-        Dim fIva As VatDataSet.IvaRow
-        Dim fIvaCompra As VatDataSet.IvaRow
+        Dim fIva As DsIva.IvaRow
+        Dim fIvaCompra As DsIva.IvaRow
 
         Dim codigo_iva As Integer
         Dim nombre_ctro As String
@@ -800,10 +800,10 @@ Partial Public Class ArticleSynchronizer
         Dim hayError_dto7 As Boolean = False
         Dim hayError_dto8 As Boolean = False
 
-        Dim dtbIva As New VatDataSet.IvaDataTable
+        Dim dtbIva As New DsIva.IvaDataTable
         Dim dtbPerfTerm As New DsPerfilesArticulos.Perfiles_TerminalDataTable
-        Dim fIva As VatDataSet.IvaRow
-        Dim fIvaCompra As VatDataSet.IvaRow
+        Dim fIva As DsIva.IvaRow
+        Dim fIvaCompra As DsIva.IvaRow
 
         Dim valorIva As Integer
         Dim codigo_perfil As Integer

@@ -38,7 +38,7 @@ Public Class CreateCustomerCommand
         Dim FormasPago As New DsFormasDePago.FormasDePagoDataTable
         Dim Rep As New DsRepresentantes.RepresentantesDataTable
         Dim Zonas As New DsZonas.ZonasDataTable
-        Dim Iva As New VatDataSet.IvaDataTable
+        Dim Iva As New DsIva.IvaDataTable
         Dim Tarifa As New DsTarifas.TarifasDataTable
 
         'Check 1-0

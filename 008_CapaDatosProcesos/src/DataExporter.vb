@@ -90,7 +90,7 @@ Partial Public Class DataExporter
     Sub New()
     End Sub
 
-    Private ReadOnly dtIva As CapaDatos.VatDataSet.IvaDataTable
+    Private ReadOnly dtIva As CapaDatos.DsIva.IvaDataTable
     Private ReadOnly dtFormasDePago As CapaDatos.DsFormasDePago.FormasDePagoDataTable
     Private ReadOnly dtPoblaciones As CapaDatos.DsPoblaciones.PoblacionesDataTable
     Private ReadOnly dtSalones As CapaDatos.DsSalones.SalonesDataTable

@@ -105,7 +105,7 @@ Partial Public Class DeliveryNoteFileImporter
                 Exit Sub
             End If
 
-            Dim vatTable As New VatDataSet.IvaDataTable
+            Dim vatTable As New DsIva.IvaDataTable
             Dim vatAdapter As New zTableAdapter
             Dim supplierAdapter As New zTableAdapter
             Dim definitionAdapter As New zTableAdapter
@@ -230,9 +230,9 @@ Partial Public Class DeliveryNoteFileImporter
                                 Exit For
                             End If
 
-                            Dim vatRow As VatDataSet.IvaRow = Nothing
+                            Dim vatRow As DsIva.IvaRow = Nothing
                             ' Exit For here leaves only this For Each, and the line loop goes on.
-                            For Each candidate As VatDataSet.IvaRow In vatTable.Select()
+                            For Each candidate As DsIva.IvaRow In vatTable.Select()
                                 If candidate.Codigo = vatCode Then
                                     vatRow = candidate
                                     Exit For
@@ -282,7 +282,7 @@ Partial Public Class DeliveryNoteFileImporter
                                 ' code if several share a rate. The code check above guarantees at
                                 ' least one match, so surchargeRate is always refreshed for this
                                 ' line.
-                                For Each candidate As VatDataSet.IvaRow In vatTable.Select()
+                                For Each candidate As DsIva.IvaRow In vatTable.Select()
                                     vatRow = candidate
                                     If vatRow.Iva = vatRate Then
                                         surchargeRate = vatRow.Recargo
@@ -541,7 +541,7 @@ Partial Public Class DeliveryNoteFileImporter
                 Exit Sub
             End If
 
-            Dim vatTable As New VatDataSet.IvaDataTable
+            Dim vatTable As New DsIva.IvaDataTable
             Dim vatAdapter As New zTableAdapter
             Dim definitionAdapter As New zTableAdapter
             Dim descriptionAdapter As New zTableAdapter
@@ -639,9 +639,9 @@ Partial Public Class DeliveryNoteFileImporter
                                 Exit For
                             End If
 
-                            Dim vatRow As VatDataSet.IvaRow = Nothing
+                            Dim vatRow As DsIva.IvaRow = Nothing
                             ' Exit For here leaves only this For Each.
-                            For Each candidate As VatDataSet.IvaRow In vatTable.Select()
+                            For Each candidate As DsIva.IvaRow In vatTable.Select()
                                 If candidate.Codigo = vatCode Then
                                     vatRow = candidate
                                     Exit For

@@ -109,7 +109,7 @@ Partial Public Class DeliveryNoteImporter
                 Exit Sub
             End If
         End If
-        Dim dsIvaTable As New CapaDatos.VatDataSet.IvaDataTable
+        Dim dsIvaTable As New CapaDatos.DsIva.IvaDataTable
         Dim tmp23 As New CapaUtil.zTableAdapter()
         Dim abrabr23 As String = "*"
         Dim tabatabla23 As String = "Iva"
@@ -384,11 +384,11 @@ Partial Public Class DeliveryNoteImporter
                     ' the loop. The value used is the one after FPorcentaje, not the raw XML rate.
                     bf = "Iva=" & CapaUtil.zSQL.Numero(tipoivaaplicado)
 
-                    Dim f As CapaDatos.VatDataSet.IvaRow = Nothing
+                    Dim f As CapaDatos.DsIva.IvaRow = Nothing
                     ' If several Iva rows share the rate, the first one returned supplies the code
                     ' and the surcharge.
                     Dim rosarows() As DataRow = dsIvaTable.Select(bf)
-                    For Each r As CapaDatos.VatDataSet.IvaRow In rosarows
+                    For Each r As CapaDatos.DsIva.IvaRow In rosarows
                         f = r
                         Exit For
                     Next

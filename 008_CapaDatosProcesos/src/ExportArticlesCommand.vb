@@ -24,8 +24,8 @@ Partial Public Class ExportArticlesCommand
 		Dim art2 As Long
 		Dim priceType As Integer
 		Dim discountType As Integer
-		Dim vatTable As VatDataSet.IvaDataTable
-		Dim vatRow As VatDataSet.IvaRow
+		Dim vatTable As DsIva.IvaDataTable
+		Dim vatRow As DsIva.IvaRow
 		Dim fields As String
 		Dim tableName As String
 		Dim filter As String
@@ -94,7 +94,7 @@ Partial Public Class ExportArticlesCommand
 			Exit Sub
 		End If
 
-		vatTable = New VatDataSet.IvaDataTable
+		vatTable = New DsIva.IvaDataTable
 		With New CapaUtil.zTableAdapter
 			.MostrarMensajesError = False
 			fields = "*"

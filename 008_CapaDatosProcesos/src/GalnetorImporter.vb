@@ -37,10 +37,10 @@ Partial Public Class GalnetorImporter
 
             Dim a As New CapaUtil.zTableAdapter
             Dim ta As New CapaUtil.zTableAdapter
-            Dim RowIva As CapaDatos.VatDataSet.IvaRow
+            Dim RowIva As CapaDatos.DsIva.IvaRow
             Dim tiva As New CapaUtil.zTableAdapter
-            Dim dtiva As CapaDatos.VatDataSet.IvaDataTable = New CapaDatos.VatDataSet.IvaDataTable
-            Dim dt As CapaDatos.VatDataSet.IvaDataTable = New CapaDatos.VatDataSet.IvaDataTable
+            Dim dtiva As CapaDatos.DsIva.IvaDataTable = New CapaDatos.DsIva.IvaDataTable
+            Dim dt As CapaDatos.DsIva.IvaDataTable = New CapaDatos.DsIva.IvaDataTable
             Dim sqlIva As String
 
             Dim NomFichero As String = FicheroArticulos
@@ -107,7 +107,7 @@ Partial Public Class GalnetorImporter
             ' lookup repeats for each of the five letters used in the Select Case below.
             sqlIva = "Iva='" & IvaN & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -123,7 +123,7 @@ Partial Public Class GalnetorImporter
 
             sqlIva = "Iva='" & IvaR & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -139,7 +139,7 @@ Partial Public Class GalnetorImporter
 
             sqlIva = "Iva='" & IvaL & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -155,7 +155,7 @@ Partial Public Class GalnetorImporter
 
             sqlIva = "Iva='" & IvaE & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -171,7 +171,7 @@ Partial Public Class GalnetorImporter
 
             sqlIva = "Iva='" & IvaSS & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -909,8 +909,8 @@ Partial Public Class GalnetorImporter
             Dim ta As New CapaUtil.zTableAdapter
             Dim tp As New CapaUtil.zTableAdapter
             Dim tiva As New CapaUtil.zTableAdapter
-            Dim dtiva As CapaDatos.VatDataSet.IvaDataTable = New CapaDatos.VatDataSet.IvaDataTable
-            Dim Rowiva As CapaDatos.VatDataSet.IvaRow
+            Dim dtiva As CapaDatos.DsIva.IvaDataTable = New CapaDatos.DsIva.IvaDataTable
+            Dim Rowiva As CapaDatos.DsIva.IvaRow
 
             Dim Articulo As String
             Dim CodigoArticulo As Decimal
@@ -1260,7 +1260,7 @@ Partial Public Class GalnetorImporter
                             tiva.Fill(dtiva, "*", "Iva", "Iva=" & CapaUtil.zSQL.Numero(PorIva), "", False, True, "")
 
                             Rowiva = Nothing
-                            For Each Dr1 As CapaDatos.VatDataSet.IvaRow In dtiva.Select
+                            For Each Dr1 As CapaDatos.DsIva.IvaRow In dtiva.Select
                                 Rowiva = Dr1
                                 Exit For
                             Next

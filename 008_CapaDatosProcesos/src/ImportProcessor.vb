@@ -25,8 +25,8 @@ Partial Public Class ImportProcessor
 
         Dim lco As CapaUtil.zTableAdapter
         Dim difn, difr, difl, dife As Decimal
-        Dim viva_estandar As CapaDatos.VatDataSet.IvaDataTable
-        Dim viva_row As CapaDatos.VatDataSet.IvaRow
+        Dim viva_estandar As CapaDatos.DsIva.IvaDataTable
+        Dim viva_row As CapaDatos.DsIva.IvaRow
         Dim scriterio As String
 
         Dim sdato As String = Nothing
@@ -83,7 +83,7 @@ Partial Public Class ImportProcessor
         ' A missing articles file ends the import silently, with no report entry.
         If Not My.Computer.FileSystem.FileExists(sfichero) Then Exit Sub
         lco = New CapaUtil.zTableAdapter
-        viva_estandar = New CapaDatos.VatDataSet.IvaDataTable
+        viva_estandar = New CapaDatos.DsIva.IvaDataTable
         bcid = New ArticuloMantenimiento(False, False, True, False, False, False, False, False, False, False, False)
         Dim oart As New FamilyLookup
         ' Any missing default aborts the whole import. The report is written straight away because
@@ -763,9 +763,9 @@ sigl:
         Dim dIVA As Decimal
         Dim diva_codigo As Decimal
         Dim idx As Decimal
-        Dim iva_row As CapaDatos.VatDataSet.IvaRow
+        Dim iva_row As CapaDatos.DsIva.IvaRow
         Dim liva As CapaUtil.zTableAdapter
-        Dim viva As CapaDatos.VatDataSet.IvaDataTable
+        Dim viva As CapaDatos.DsIva.IvaDataTable
         Dim sign As Decimal
         Dim dunidades_finales As Decimal
         Dim lf As CapaUtil.zTableAdapter
@@ -789,7 +789,7 @@ sigl:
         lf = New CapaUtil.zTableAdapter
         lc = New CapaUtil.zTableAdapter
         liva = New CapaUtil.zTableAdapter
-        viva = New CapaDatos.VatDataSet.IvaDataTable
+        viva = New CapaDatos.DsIva.IvaDataTable
         slinidfac = ""
         aca = New CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraDataTable
         ' dalbac builds and saves the note. dalbal is only used to get the next note number.

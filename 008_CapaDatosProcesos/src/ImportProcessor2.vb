@@ -52,10 +52,10 @@ Partial Public Class ImportProcessor2
       If pricesSetting.IndexOf("5") >= 0 Then updatePrice(5) = True
 
       Dim vatAdapter As New CapaUtil.zTableAdapter
-      Dim vatTable As CapaDatos.VatDataSet.IvaDataTable
-      vatTable = New CapaDatos.VatDataSet.IvaDataTable
+      Dim vatTable As CapaDatos.DsIva.IvaDataTable
+      vatTable = New CapaDatos.DsIva.IvaDataTable
 
-      Dim vatRow As CapaDatos.VatDataSet.IvaRow
+      Dim vatRow As CapaDatos.DsIva.IvaRow
 
       Dim fileText As String
       Dim validationErrors As String
@@ -96,7 +96,7 @@ Partial Public Class ImportProcessor2
       filter = "Iva='" & vatNormal & "'"
       vatRow = Nothing
       For Each item As DataRow In vatTable.Select(filter)
-        vatRow = CType(item, CapaDatos.VatDataSet.IvaRow)
+        vatRow = CType(item, CapaDatos.DsIva.IvaRow)
         Exit For
       Next
       If Not vatRow Is Nothing Then
@@ -112,7 +112,7 @@ Partial Public Class ImportProcessor2
       filter = "Iva='" & vatReduced & "'"
       vatRow = Nothing
       For Each item As DataRow In vatTable.Select(filter)
-        vatRow = CType(item, CapaDatos.VatDataSet.IvaRow)
+        vatRow = CType(item, CapaDatos.DsIva.IvaRow)
         Exit For
       Next
       If Not vatRow Is Nothing Then
@@ -128,7 +128,7 @@ Partial Public Class ImportProcessor2
       filter = "Iva='" & vatLow & "'"
       vatRow = Nothing
       For Each item As DataRow In vatTable.Select(filter)
-        vatRow = CType(item, CapaDatos.VatDataSet.IvaRow)
+        vatRow = CType(item, CapaDatos.DsIva.IvaRow)
         Exit For
       Next
       If Not vatRow Is Nothing Then
@@ -144,7 +144,7 @@ Partial Public Class ImportProcessor2
       filter = "Iva='" & vatExempt & "'"
       vatRow = Nothing
       For Each item As DataRow In vatTable.Select(filter)
-        vatRow = CType(item, CapaDatos.VatDataSet.IvaRow)
+        vatRow = CType(item, CapaDatos.DsIva.IvaRow)
         Exit For
       Next
       If Not vatRow Is Nothing Then
@@ -877,8 +877,8 @@ Partial Public Class ImportProcessor2
       Dim vatAdapter As New CapaUtil.zTableAdapter
       Dim headerAdapter As New CapaUtil.zTableAdapter
       Dim vatRateAdapter As New CapaUtil.zTableAdapter
-      Dim vatTable As New CapaDatos.VatDataSet.IvaDataTable
-      Dim vatRow As CapaDatos.VatDataSet.IvaRow
+      Dim vatTable As New CapaDatos.DsIva.IvaDataTable
+      Dim vatRow As CapaDatos.DsIva.IvaRow
       Dim errors As String
       Dim supplierNoteCode As String = ""
       Dim noteDate As Date
@@ -1152,7 +1152,7 @@ Partial Public Class ImportProcessor2
                                 vatRateAdapter.Fill(vatTable, "*", "Iva", "Iva=" & CapaUtil.zSQL.Numero(vatRate), "", False, True, "")
                                 vatRow = Nothing
                                 For Each item As DataRow In vatTable.Select()
-                                  vatRow = CType(item, CapaDatos.VatDataSet.IvaRow)
+                                  vatRow = CType(item, CapaDatos.DsIva.IvaRow)
                                   Exit For
                                 Next
                                 If Not vatRow Is Nothing Then

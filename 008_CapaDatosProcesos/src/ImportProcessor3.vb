@@ -58,8 +58,8 @@ Partial Public Class ImportProcessor3
             Dim fields(16) As String, altFields(3) As String
             Dim fieldCount As Integer, altFieldCount As Integer
             Dim validationErrors As String
-            Dim vatTable As New VatDataSet.IvaDataTable
-            Dim vatRow As VatDataSet.IvaRow
+            Dim vatTable As New DsIva.IvaDataTable
+            Dim vatRow As DsIva.IvaRow
             Dim filter As String
             Dim normalVatCode As Decimal, reducedVatCode As Decimal, superReducedVatCode As Decimal, exemptVatCode As Decimal
             Dim normalVatPct As Decimal, reducedVatPct As Decimal, superReducedVatPct As Decimal, exemptVatPct As Decimal
@@ -100,7 +100,7 @@ Partial Public Class ImportProcessor3
             ' exist before any file is opened, even if the files use only some of them.
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, VatDataSet.IvaRow)
+                vatRow = CType(foundRow, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -118,7 +118,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva='" & CStr(reducedVat) & "'"
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, VatDataSet.IvaRow)
+                vatRow = CType(foundRow, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -135,7 +135,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva='" & CStr(superReducedVat) & "'"
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, VatDataSet.IvaRow)
+                vatRow = CType(foundRow, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -152,7 +152,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva='" & CStr(exemptVat) & "'"
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, VatDataSet.IvaRow)
+                vatRow = CType(foundRow, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -737,8 +737,8 @@ Partial Public Class ImportProcessor3
             Dim headerFieldCount As Integer, lineFieldCount As Integer
             Dim validationErrors As String, fileName As String
             Dim vatAdapter As New zTableAdapter
-            Dim vatTable As New VatDataSet.IvaDataTable
-            Dim vatRow As VatDataSet.IvaRow
+            Dim vatTable As New DsIva.IvaDataTable
+            Dim vatRow As DsIva.IvaRow
             Dim supplierNoteNumber As String = ""
             Dim noteDate As Date
             Dim note As New PriceUpdater2(True, False)
@@ -794,7 +794,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva=" & CStr(normalVat)
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, VatDataSet.IvaRow)
+                vatRow = CType(foundRow, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -811,7 +811,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva=" & CStr(reducedVat)
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, VatDataSet.IvaRow)
+                vatRow = CType(foundRow, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -828,7 +828,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva=" & CStr(superReducedVat)
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, VatDataSet.IvaRow)
+                vatRow = CType(foundRow, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -845,7 +845,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva=" & CStr(exemptVat)
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, VatDataSet.IvaRow)
+                vatRow = CType(foundRow, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then

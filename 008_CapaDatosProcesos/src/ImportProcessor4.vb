@@ -42,7 +42,7 @@ Partial Public Class ImportProcessor4
         Dim precio As Decimal
         Dim field_strings As String()
         '--------------------------------------------
-        Dim dt_iva As New VatDataSet.IvaDataTable
+        Dim dt_iva As New DsIva.IvaDataTable
         Dim filter_string As String
         Dim codigo4 As Decimal
         Dim codigo5 As Decimal
@@ -87,7 +87,7 @@ Partial Public Class ImportProcessor4
         zt.Fill(dt_iva, "*", "Iva", "", "Codigo", False, True, "")
 
         filter_string = "Iva='" & CodigoIva4 & "'"
-        Dim aquesta_row_iva As VatDataSet.IvaRow = Nothing
+        Dim aquesta_row_iva As DsIva.IvaRow = Nothing
         ' For Each with Exit For keeps the first matching row. When nothing matches, the variable
         ' keeps the Nothing set just above and the import stops.
         For Each aquesta_row_iva In dt_iva.Select(filter_string)
@@ -661,7 +661,7 @@ Partial Public Class ImportProcessor4
         '---------------------------------------
 
         Dim zt As New CapaUtil.zTableAdapter
-        Dim dt_iva As New VatDataSet.IvaDataTable
+        Dim dt_iva As New DsIva.IvaDataTable
         Dim filter_string As String
         Dim codigo4, iva4 As Decimal
         Dim codigo5, iva5 As Decimal
@@ -683,7 +683,7 @@ Partial Public Class ImportProcessor4
             eltxt += "*ALBARANES DE COMPRA*" & vbCrLf
         End If
 
-        Dim aquesta_row_iva As VatDataSet.IvaRow
+        Dim aquesta_row_iva As DsIva.IvaRow
 
         'Comprobar Proveedor
         Dim nProveedor As New SupplierReader

@@ -34,8 +34,8 @@ Partial Public Class ImportRoutines
             Dim articleCode As Decimal
             Dim minFields As Integer
             Dim validationErrors As String
-            Dim vatTable As New VatDataSet.IvaDataTable()
-            Dim vatRow As VatDataSet.IvaRow
+            Dim vatTable As New DsIva.IvaDataTable()
+            Dim vatRow As DsIva.IvaRow
             Dim filter As String
             Dim vatCodeA, vatCodeM, vatCodeB, vatCodeX, vatCodeE, vatCodeG, vatCodeH As Decimal
             Dim fileName As String
@@ -64,7 +64,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateA) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, VatDataSet.IvaRow)
+                vatRow = CType(row, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -80,7 +80,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateM) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, VatDataSet.IvaRow)
+                vatRow = CType(row, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -96,7 +96,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateX) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, VatDataSet.IvaRow)
+                vatRow = CType(row, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -112,7 +112,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateB) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, VatDataSet.IvaRow)
+                vatRow = CType(row, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -128,7 +128,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateE) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, VatDataSet.IvaRow)
+                vatRow = CType(row, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -144,7 +144,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateG) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, VatDataSet.IvaRow)
+                vatRow = CType(row, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -160,7 +160,7 @@ Partial Public Class ImportRoutines
             filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateH)
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, VatDataSet.IvaRow)
+                vatRow = CType(row, DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -609,8 +609,8 @@ Partial Public Class ImportRoutines
             Dim minHeaderFields, minLineFields As Integer
             Dim validationErrors, fileName As String
             Dim vatAdapter As New CapaUtil.zTableAdapter()
-            Dim vatTable As New VatDataSet.IvaDataTable()
-            Dim vatRow As VatDataSet.IvaRow
+            Dim vatTable As New DsIva.IvaDataTable()
+            Dim vatRow As DsIva.IvaRow
             Dim noteDate As Date
             Dim deliveryNote As New PriceUpdater2(True, False)
             Dim numberingNote As New PriceUpdater2(False, False)
@@ -648,7 +648,7 @@ Partial Public Class ImportRoutines
                 Dim files As ObjectModel.ReadOnlyCollection(Of String)
 
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, VatDataSet.IvaRow)
+                    vatRow = CType(row, DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -665,7 +665,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateM)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, VatDataSet.IvaRow)
+                    vatRow = CType(row, DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -682,7 +682,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateE)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, VatDataSet.IvaRow)
+                    vatRow = CType(row, DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -699,7 +699,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateB)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, VatDataSet.IvaRow)
+                    vatRow = CType(row, DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -716,7 +716,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateX)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, VatDataSet.IvaRow)
+                    vatRow = CType(row, DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -733,7 +733,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateG)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, VatDataSet.IvaRow)
+                    vatRow = CType(row, DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -750,7 +750,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateH)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, VatDataSet.IvaRow)
+                    vatRow = CType(row, DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then

@@ -88,7 +88,7 @@ Partial Public Class IvaDocumentForm
     Private _pageIndex As Integer
     Private _lastRefresh As DateTime
     Private _currentLine As TerminalSeriesCatalog
-    Private _ivaTable As VatDataSet.IvaDataTable
+    Private _ivaTable As CapaDatos.DsIva.IvaDataTable
     Private _clientDocument As ClientDbDocument
     Private _clientPassData As PassThroughClientDocument.DatosClienteDePaso
     Private _isDirty As Boolean

@@ -75,7 +75,7 @@ Public Class ModifyArticleOfProfileCommand
 
         ' Control de errores para los datos de la interfaz.
         '- '   Iva de venta. Validar que existe dentro de la tabla de ivas.
-        Dim diva As New VatDataSet.IvaDataTable
+        Dim diva As New DsIva.IvaDataTable
         ' Loads the whole Iva table so that FindByCodigo can look the code up by key in memory.
         com.Fill(diva, "*", "Iva", "", "", False, True, "")
 
@@ -88,7 +88,7 @@ Public Class ModifyArticleOfProfileCommand
         ' Validación del código de iva que está indicado en el artículo.
         Dim noExisteCodigoIva As Boolean = False
         Dim codigoivaenfichero As Integer = entrada.Article.TAVCode
-        Dim drNuevo As VatDataSet.IvaRow = Nothing
+        Dim drNuevo As DsIva.IvaRow = Nothing
         ' FindByCodigo returns Nothing when the code is not in the table.
         drNuevo = diva.FindByCodigo(codigoivaenfichero)
 
@@ -166,130 +166,130 @@ Public Class ModifyArticleOfProfileCommand
         With entrada.Article
             ' Every field below is copied from the request over the loaded record. A field left
             ' out of this block keeps its stored value.
-            bcs.ahub.Descripcion = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).ArtDescription
-            bcs.ahub.PVP1 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price1
-            bcs.ahub.PVP2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price2
-            bcs.ahub.PVP3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price3
-            bcs.ahub.PVP4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price4
-            bcs.ahub.PVP5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price5
-            bcs.ahub.Dto1 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct1
-            bcs.ahub.Dto2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct2
-            bcs.ahub.Dto3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct3
-            bcs.ahub.Dto4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct4
-            bcs.ahub.Dto5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct5
+            bcs.ArticleRow.Descripcion = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).ArtDescription
+            bcs.ArticleRow.PVP1 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price1
+            bcs.ArticleRow.PVP2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price2
+            bcs.ArticleRow.PVP3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price3
+            bcs.ArticleRow.PVP4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price4
+            bcs.ArticleRow.PVP5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Price5
+            bcs.ArticleRow.Dto1 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct1
+            bcs.ArticleRow.Dto2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct2
+            bcs.ArticleRow.Dto3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct3
+            bcs.ArticleRow.Dto4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct4
+            bcs.ArticleRow.Dto5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Dct5
             ' The Iva code is stored as Decimal, so it is converted from the request's numeric
             ' type.
-            bcs.ahub.Cod_Iva_Venta = CDec(.TAVCode)
-            bcs.ahub.Descripcion_Graf_Lin_1 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).GraphDescrip1
-            bcs.ahub.Descripcion_Graf_Lin_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).GraphDescrip2
-            bcs.ahub.Descripcion_Graf_Lin_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).GraphDescrip3
-            bcs.ahub.Impresoras_Aux = .AuxPrinters
-            bcs.ahub.Confimacion_Precio = .PriceConfirmation
-            bcs.ahub.Comisionable = .Commissionable
-            bcs.ahub.Descripcion_Libre = .FreeDescription
-            bcs.ahub.Precio_Modificable = .ModifiablePrice
-            bcs.ahub.No_Imprimir_Ticket_Si_Valor_Cero = .DontPrintTicketValue0
-            bcs.ahub.Es_Peso = .Weight
-            bcs.ahub.No_Avisar_Si_Precio_O_Unid_Cero = .DontNotifyUnitsPrice0
-            bcs.ahub.Avisar_Modif_Precio_Peso = .NotifyModifyPriceUnits
-            bcs.ahub.Articulo_Dos_Por_Uno = .TwoForOne
-            bcs.ahub.Combinable = .IsCombinable
-            bcs.ahub.Descripcion_Combinado = .CombinedDescription
-            bcs.ahub.Precio_Base_Combinado_1 = .CombBasePrice1
-            bcs.ahub.Precio_Base_Combinado_2 = .CombBasePrice2
-            bcs.ahub.Precio_Base_Combinado_3 = .CombBasePrice3
-            bcs.ahub.Precio_Base_Combinado_4 = .CombBasePrice4
-            bcs.ahub.Precio_Base_Combinado_5 = .CombBasePrice5
-            bcs.ahub.Precio_Aux_Combinado_1 = .CombAuxPrice1
-            bcs.ahub.Precio_Aux_Combinado_2 = .CombAuxPrice2
-            bcs.ahub.Precio_Aux_Combinado_3 = .CombAuxPrice3
-            bcs.ahub.Precio_Aux_Combinado_4 = .CombAuxPrice4
-            bcs.ahub.Precio_Aux_Combinado_5 = .CombAuxPrice5
-            bcs.ahub.Activar_Siempre_Combinado = .ActivateAlwaysCombined
+            bcs.ArticleRow.Cod_Iva_Venta = CDec(.TAVCode)
+            bcs.ArticleRow.Descripcion_Graf_Lin_1 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).GraphDescrip1
+            bcs.ArticleRow.Descripcion_Graf_Lin_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).GraphDescrip2
+            bcs.ArticleRow.Descripcion_Graf_Lin_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).GraphDescrip3
+            bcs.ArticleRow.Impresoras_Aux = .AuxPrinters
+            bcs.ArticleRow.Confimacion_Precio = .PriceConfirmation
+            bcs.ArticleRow.Comisionable = .Commissionable
+            bcs.ArticleRow.Descripcion_Libre = .FreeDescription
+            bcs.ArticleRow.Precio_Modificable = .ModifiablePrice
+            bcs.ArticleRow.No_Imprimir_Ticket_Si_Valor_Cero = .DontPrintTicketValue0
+            bcs.ArticleRow.Es_Peso = .Weight
+            bcs.ArticleRow.No_Avisar_Si_Precio_O_Unid_Cero = .DontNotifyUnitsPrice0
+            bcs.ArticleRow.Avisar_Modif_Precio_Peso = .NotifyModifyPriceUnits
+            bcs.ArticleRow.Articulo_Dos_Por_Uno = .TwoForOne
+            bcs.ArticleRow.Combinable = .IsCombinable
+            bcs.ArticleRow.Descripcion_Combinado = .CombinedDescription
+            bcs.ArticleRow.Precio_Base_Combinado_1 = .CombBasePrice1
+            bcs.ArticleRow.Precio_Base_Combinado_2 = .CombBasePrice2
+            bcs.ArticleRow.Precio_Base_Combinado_3 = .CombBasePrice3
+            bcs.ArticleRow.Precio_Base_Combinado_4 = .CombBasePrice4
+            bcs.ArticleRow.Precio_Base_Combinado_5 = .CombBasePrice5
+            bcs.ArticleRow.Precio_Aux_Combinado_1 = .CombAuxPrice1
+            bcs.ArticleRow.Precio_Aux_Combinado_2 = .CombAuxPrice2
+            bcs.ArticleRow.Precio_Aux_Combinado_3 = .CombAuxPrice3
+            bcs.ArticleRow.Precio_Aux_Combinado_4 = .CombAuxPrice4
+            bcs.ArticleRow.Precio_Aux_Combinado_5 = .CombAuxPrice5
+            bcs.ArticleRow.Activar_Siempre_Combinado = .ActivateAlwaysCombined
             ' Combined options arrive as enumerations and are stored as Decimal codes.
-            bcs.ahub.Obligatoriedad_Combinado = CType(.MandatoryCombined, Decimal)
-            bcs.ahub.Tipo_Asociacion_Combinado = CType(.CombinedAssocType, Decimal)
-            bcs.ahub.Depto_Asoc_Combinado = CType(.CombinedDepartmentAssoc, Decimal)
-            bcs.ahub.Maxipantalla_Asoc_Combinado = CType(.CombinedMaxiscreenAssoc, Decimal)
-            bcs.ahub.AplicarDtosDelArticuloEn_Combinados = .ApplyDiscountsInComb
-            bcs.ahub.Descripcion_Proporcion_1 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion1Description
-            bcs.ahub.Activar_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Active
-            bcs.ahub.Activar_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Active
-            bcs.ahub.Activar_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Active
-            bcs.ahub.Activar_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Active
-            bcs.ahub.Activar_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Active
-            bcs.ahub.Activar_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Active
-            bcs.ahub.Activar_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Active
-            bcs.ahub.Activar_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Active
-            bcs.ahub.Cantidad_Descontar_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Amount
-            bcs.ahub.Cantidad_Descontar_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Amount
-            bcs.ahub.Cantidad_Descontar_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Amount
-            bcs.ahub.Cantidad_Descontar_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Amount
-            bcs.ahub.Cantidad_Descontar_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Amount
-            bcs.ahub.Cantidad_Descontar_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Amount
-            bcs.ahub.Cantidad_Descontar_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Amount
-            bcs.ahub.Cantidad_Descontar_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Amount
-            bcs.ahub.Descripcion_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Description
-            bcs.ahub.Descripcion_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Description
-            bcs.ahub.Descripcion_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Description
-            bcs.ahub.Descripcion_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Description
-            bcs.ahub.Descripcion_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Description
-            bcs.ahub.Descripcion_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Description
-            bcs.ahub.Descripcion_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Description
-            bcs.ahub.Descripcion_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Description
-            bcs.ahub.PVP1_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price1
-            bcs.ahub.PVP1_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price1
-            bcs.ahub.PVP1_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price1
-            bcs.ahub.PVP1_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price1
-            bcs.ahub.PVP1_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price1
-            bcs.ahub.PVP1_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price1
-            bcs.ahub.PVP1_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price1
-            bcs.ahub.PVP1_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price1
-            bcs.ahub.PVP2_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price2
-            bcs.ahub.PVP2_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price2
-            bcs.ahub.PVP2_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price2
-            bcs.ahub.PVP2_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price2
-            bcs.ahub.PVP2_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price2
-            bcs.ahub.PVP2_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price2
-            bcs.ahub.PVP2_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price2
-            bcs.ahub.PVP2_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price2
-            bcs.ahub.PVP3_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price3
-            bcs.ahub.PVP3_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price3
-            bcs.ahub.PVP3_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price3
-            bcs.ahub.PVP3_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price3
-            bcs.ahub.PVP3_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price3
-            bcs.ahub.PVP3_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price3
-            bcs.ahub.PVP3_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price3
-            bcs.ahub.PVP3_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price3
-            bcs.ahub.PVP4_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price4
-            bcs.ahub.PVP4_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price4
-            bcs.ahub.PVP4_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price4
-            bcs.ahub.PVP4_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price4
-            bcs.ahub.PVP4_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price4
-            bcs.ahub.PVP4_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price4
-            bcs.ahub.PVP4_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price4
-            bcs.ahub.PVP4_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price4
-            bcs.ahub.PVP5_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price5
-            bcs.ahub.PVP5_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price5
-            bcs.ahub.PVP5_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price5
-            bcs.ahub.PVP5_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price5
-            bcs.ahub.PVP5_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price5
-            bcs.ahub.PVP5_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price5
-            bcs.ahub.PVP5_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price5
-            bcs.ahub.PVP5_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price5
-            bcs.ahub.PLU_Descontar_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2PluDiscount
-            bcs.ahub.PLU_Descontar_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3PluDiscount
-            bcs.ahub.PLU_Descontar_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4PluDiscount
-            bcs.ahub.PLU_Descontar_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5PluDiscount
-            bcs.ahub.PLU_Descontar_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6PluDiscount
-            bcs.ahub.PLU_Descontar_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7PluDiscount
-            bcs.ahub.PLU_Descontar_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8PluDiscount
-            bcs.ahub.PLU_Descontar_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9PluDiscount
-            bcs.ahub.AplicarDtosDelArticuloEn_Proporciones = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).ApplyDiscountsInProp
+            bcs.ArticleRow.Obligatoriedad_Combinado = CType(.MandatoryCombined, Decimal)
+            bcs.ArticleRow.Tipo_Asociacion_Combinado = CType(.CombinedAssocType, Decimal)
+            bcs.ArticleRow.Depto_Asoc_Combinado = CType(.CombinedDepartmentAssoc, Decimal)
+            bcs.ArticleRow.Maxipantalla_Asoc_Combinado = CType(.CombinedMaxiscreenAssoc, Decimal)
+            bcs.ArticleRow.AplicarDtosDelArticuloEn_Combinados = .ApplyDiscountsInComb
+            bcs.ArticleRow.Descripcion_Proporcion_1 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion1Description
+            bcs.ArticleRow.Activar_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Active
+            bcs.ArticleRow.Activar_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Active
+            bcs.ArticleRow.Activar_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Active
+            bcs.ArticleRow.Activar_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Active
+            bcs.ArticleRow.Activar_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Active
+            bcs.ArticleRow.Activar_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Active
+            bcs.ArticleRow.Activar_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Active
+            bcs.ArticleRow.Activar_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Active
+            bcs.ArticleRow.Cantidad_Descontar_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Amount
+            bcs.ArticleRow.Cantidad_Descontar_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Amount
+            bcs.ArticleRow.Cantidad_Descontar_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Amount
+            bcs.ArticleRow.Cantidad_Descontar_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Amount
+            bcs.ArticleRow.Cantidad_Descontar_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Amount
+            bcs.ArticleRow.Cantidad_Descontar_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Amount
+            bcs.ArticleRow.Cantidad_Descontar_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Amount
+            bcs.ArticleRow.Cantidad_Descontar_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Amount
+            bcs.ArticleRow.Descripcion_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Description
+            bcs.ArticleRow.Descripcion_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Description
+            bcs.ArticleRow.Descripcion_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Description
+            bcs.ArticleRow.Descripcion_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Description
+            bcs.ArticleRow.Descripcion_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Description
+            bcs.ArticleRow.Descripcion_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Description
+            bcs.ArticleRow.Descripcion_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Description
+            bcs.ArticleRow.Descripcion_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Description
+            bcs.ArticleRow.PVP1_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price1
+            bcs.ArticleRow.PVP1_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price1
+            bcs.ArticleRow.PVP1_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price1
+            bcs.ArticleRow.PVP1_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price1
+            bcs.ArticleRow.PVP1_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price1
+            bcs.ArticleRow.PVP1_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price1
+            bcs.ArticleRow.PVP1_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price1
+            bcs.ArticleRow.PVP1_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price1
+            bcs.ArticleRow.PVP2_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price2
+            bcs.ArticleRow.PVP2_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price2
+            bcs.ArticleRow.PVP2_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price2
+            bcs.ArticleRow.PVP2_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price2
+            bcs.ArticleRow.PVP2_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price2
+            bcs.ArticleRow.PVP2_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price2
+            bcs.ArticleRow.PVP2_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price2
+            bcs.ArticleRow.PVP2_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price2
+            bcs.ArticleRow.PVP3_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price3
+            bcs.ArticleRow.PVP3_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price3
+            bcs.ArticleRow.PVP3_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price3
+            bcs.ArticleRow.PVP3_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price3
+            bcs.ArticleRow.PVP3_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price3
+            bcs.ArticleRow.PVP3_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price3
+            bcs.ArticleRow.PVP3_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price3
+            bcs.ArticleRow.PVP3_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price3
+            bcs.ArticleRow.PVP4_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price4
+            bcs.ArticleRow.PVP4_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price4
+            bcs.ArticleRow.PVP4_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price4
+            bcs.ArticleRow.PVP4_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price4
+            bcs.ArticleRow.PVP4_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price4
+            bcs.ArticleRow.PVP4_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price4
+            bcs.ArticleRow.PVP4_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price4
+            bcs.ArticleRow.PVP4_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price4
+            bcs.ArticleRow.PVP5_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2Price5
+            bcs.ArticleRow.PVP5_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3Price5
+            bcs.ArticleRow.PVP5_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4Price5
+            bcs.ArticleRow.PVP5_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5Price5
+            bcs.ArticleRow.PVP5_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6Price5
+            bcs.ArticleRow.PVP5_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7Price5
+            bcs.ArticleRow.PVP5_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8Price5
+            bcs.ArticleRow.PVP5_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9Price5
+            bcs.ArticleRow.PLU_Descontar_Proporcion_2 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion2PluDiscount
+            bcs.ArticleRow.PLU_Descontar_Proporcion_3 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion3PluDiscount
+            bcs.ArticleRow.PLU_Descontar_Proporcion_4 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion4PluDiscount
+            bcs.ArticleRow.PLU_Descontar_Proporcion_5 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion5PluDiscount
+            bcs.ArticleRow.PLU_Descontar_Proporcion_6 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion6PluDiscount
+            bcs.ArticleRow.PLU_Descontar_Proporcion_7 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion7PluDiscount
+            bcs.ArticleRow.PLU_Descontar_Proporcion_8 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion8PluDiscount
+            bcs.ArticleRow.PLU_Descontar_Proporcion_9 = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).Proportion9PluDiscount
+            bcs.ArticleRow.AplicarDtosDelArticuloEn_Proporciones = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).ApplyDiscountsInProp
 
             ' Null in the request keeps the value just read, so a client that omits this flag does
             ' not reset it.
-            bcs.ahub.NO_VenderComoInvitacion = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).NotAllowedAsInvitation.GetValueOrDefault(bcs.ahub.NO_VenderComoInvitacion)
+            bcs.ArticleRow.NO_VenderComoInvitacion = CType(entrada.Article, BrabeRo.WebLink_Comandos_InOut.SupplementDataType).NotAllowedAsInvitation.GetValueOrDefault(bcs.ArticleRow.NO_VenderComoInvitacion)
         End With
 
         ' Validación del suplemento de artículo.

@@ -367,7 +367,7 @@ Partial Public Class OrderHeaderValidator
 
             'Valida Porcen_Iva
             If Columna.ColumnName = "Porcen_Iva" Then
-                If Not TaxCalculator.Porcen_Iva_Aceptable(drLinea.Porcen_Iva) Then
+                If Not TaxCalculator.EsPorcentajeIvaValido(drLinea.Porcen_Iva) Then
                     MensajeError = String.Format(Traduc(5706), AppState.GeneralParams.Nombre_Impuesto_Corto) ' % de {0} no aceptado"
                 Else
                     ' Line and header taxes are recalculated only for an accepted rate.

@@ -48,7 +48,7 @@ Partial Public Class PosTerminalConfig
     Dim _extraTable As DataTable
     ReadOnly _noMoreTicketsData As DsConfigNoMasTickets
     ReadOnly _transferReasons As Global.CapaDatos_Stocks.DsMotivosTraspaso
-    ReadOnly _vatTable As Global.CapaDatos.VatDataSet.IvaDataTable
+    ReadOnly _vatTable As Global.CapaDatos.DsIva.IvaDataTable
     ReadOnly _androidPaymentMethods As Global.CapaDatos.DsConfigAndroid.Config_Android_FormasPagoDataTable
     Dim _allowsSplitTickets As Boolean
     Dim _allowsTipping As Boolean

@@ -107,7 +107,7 @@ Partial Public Class PriceUpdater2
 
                         If .Anyadir_Incremento_IVA Then
 
-                            TaxCalculator.TasaTipoIva(.Codigo_IVA_Venta, Tasa_Tipo_Iva_Venta, Tasa_Recargo_Venta)
+                            TaxCalculator.ObtenerPorcentajes(.Codigo_IVA_Venta, Tasa_Tipo_Iva_Venta, Tasa_Recargo_Venta)
 
                         End If
 

@@ -424,15 +424,15 @@ Public Class ProductExporter
                         ' dropped. Any column still False at the end is copied as it is.
                         control = False
                         If reTable.Columns(i).Caption = "Cod_IVA_Compra" Then
-                            ' Only the translated code goes to the file. iPorc_Recargo is not
+                            ' Only the code's tax rate goes to the file. iPorc_Recargo is not
                             ' written.
-                            Call TaxCalculator.xIvaRec(dr(i), iCod_IVA, iPorc_Recargo)
+                            Call TaxCalculator.ObtenerPorcentajes(dr(i), iCod_IVA, iPorc_Recargo)
                             reCadena = reCadena & iCod_IVA.ToString & SepCampos
                             control = True
                         End If
 
                         If reTable.Columns(i).Caption = "Codigo_IVA_Venta" Then
-                            Call TaxCalculator.xIvaRec(dr(i), iCod_IVA, iPorc_Recargo)
+                            Call TaxCalculator.ObtenerPorcentajes(dr(i), iCod_IVA, iPorc_Recargo)
                             reCadena = reCadena & iCod_IVA.ToString & SepCampos
                             control = True
                         End If
@@ -608,7 +608,7 @@ Public Class ProductExporter
                         End If
 
                         If reTable.Columns(i).Caption = "Cod_IVA_Compra" Then
-                            Call TaxCalculator.xIvaRec(dr(i), iCod_IVA, iPorc_Recargo)
+                            Call TaxCalculator.ObtenerPorcentajes(dr(i), iCod_IVA, iPorc_Recargo)
                             ' The VAT code is written as a right-aligned 5-character number with a
                             ' dot.
                             pvp = zDecimales.bDec(iCod_IVA, 2)
@@ -712,7 +712,7 @@ Public Class ProductExporter
                         End If
 
                         If reTable.Columns(i).Caption = "Codigo_IVA_Venta" Then
-                            Call TaxCalculator.xIvaRec(dr(i), iCod_IVA, iPorc_Recargo)
+                            Call TaxCalculator.ObtenerPorcentajes(dr(i), iCod_IVA, iPorc_Recargo)
                             pvp = zDecimales.bDec(iCod_IVA, 2)
                             pvp = pvp.PadLeft(5, " ")
                             pvp = pvp.Replace(",", ".")

@@ -781,7 +781,7 @@ Partial Public Class ProfileArticleService
 
 
         'Construir respuesta con datos de perfil
-        Dim tablaIVA As New VatDataSet.IvaDataTable
+        Dim tablaIVA As New DsIva.IvaDataTable
         If Me.clsVenta.ObtenerTiposIva(tablaIVA) = False Then
             Return New ArticlesProfileSet(ArticlesProfileSet.ArticlesStatus.Error_Tipos_Iva)
         End If
@@ -794,7 +794,7 @@ Partial Public Class ProfileArticleService
 
             ' The tax code is converted to an integer and quoted in a DataTable filter expression.
             ' Example: Cod_Iva_Venta 3 gives "Codigo='3'".
-            Dim eRows_Iva() As VatDataSet.IvaRow = CType(tablaIVA.Select(String.Format("Codigo='{0}'", Convert.ToInt32(art.Cod_Iva_Venta))), VatDataSet.IvaRow())
+            Dim eRows_Iva() As DsIva.IvaRow = CType(tablaIVA.Select(String.Format("Codigo='{0}'", Convert.ToInt32(art.Cod_Iva_Venta))), DsIva.IvaRow())
             Dim tavPer As Decimal
             ' A tax code with no matching row yields TAVPer = -1 instead of an error, so one
             ' missing rate does not fail the search.
@@ -815,7 +815,7 @@ Partial Public Class ProfileArticleService
             ' The same rule as the department: the description is looked up only for a nonzero
             ' code, otherwise it stays empty.
             If (art.Maxipantalla_Asoc_Combinado <> 0) Then
-                combAssocMaxipantallaDesc = MaxiPantallas.uQuery_Maxipantalla(art.Maxipantalla_Asoc_Combinado, False)
+                combAssocMaxipantallaDesc = MaxiPantallas.ObtenerDescripcion(art.Maxipantalla_Asoc_Combinado, False)
             End If
 
             'Convertir contenido en Clase resultado
@@ -980,11 +980,11 @@ Partial Public Class ProfileArticleService
     ''' <param name="artPerfilEntry">Entrada de la base de datos con todos los valores reales de un suministro</param>
     ''' <param name="artWL">Formato de exportación en WebLink</param>
     Public Sub FillArticleFromRow(ByVal artPerfilEntry As DsArticulosPerfiles.Articulos_PerfilRow, ByVal artWL As LantaZa.WebLink_ComandosEncriptados_InOut.InternalProfileArticlesDataType)
-        ' Here the tax percent comes from TaxCalculator.ObtenerTAV for each call, rather than from
+        ' Here the tax percent comes from TaxCalculator.Obtener_Porcentaje_TAV for each call, rather than from
         ' a table loaded once as in SearchProfileArticles. The -1 fallback used there is not
         ' applied.
         Dim tavPer As Decimal
-        tavPer = TaxCalculator.ObtenerTAV(artPerfilEntry.Cod_Iva_Venta)
+        tavPer = TaxCalculator.Obtener_Porcentaje_TAV(artPerfilEntry.Cod_Iva_Venta)
 
         'Convertir contenido en Clase resultado
         CType(artWL, BrabeRo.WebLink_Comandos_InOut.Supplement).ArtCode = Convert.ToInt64(artPerfilEntry.Cod_Articulo)

@@ -749,7 +749,7 @@ Partial Public Class SalesNoteMaintenance
 
         ' The VAT percentage always comes from the delivery-note series, even when invoices are
         ' being queried.
-        PorcentajeIva = TaxCalculator.GetPorcentajeIva(DRSerieAlbaranes.Codigo_Iva)
+        PorcentajeIva = TaxCalculator.Obtener_Porcentaje_TAV(DRSerieAlbaranes.Codigo_Iva)
 
         ' Card payment only needs the VAT percentage. No amount is summed.
         If Consulta.TipoFacturacion = EnumeracionesVentaWeb.TipoCredito.Tarjeta Then
@@ -855,13 +855,13 @@ Partial Public Class SalesNoteMaintenance
             ' other mode uses each article's own sales VAT code.
             If DRSerie.Iva_Articulo_o_Iva_Cliente_Ventas = 2 Then
                 ValorIvaVentasCliente = Documento.PaidAmount
-                TaxCalculator.GetPorcentajeIva(ValorIvaVentasCliente, Iva, Recargo)
+                TaxCalculator.ObtenerPorcentajes(ValorIvaVentasCliente, Iva, Recargo)
                 DesglosarIva = True
             End If
 
             If DRSerie.Iva_Articulo_o_Iva_Cliente_Ventas = 3 Then
                 ValorIvaVentasCliente = DRSerie.Codigo_Iva
-                TaxCalculator.GetPorcentajeIva(ValorIvaVentasCliente, Iva, Recargo)
+                TaxCalculator.ObtenerPorcentajes(ValorIvaVentasCliente, Iva, Recargo)
                 DesglosarIva = True
             End If
 
@@ -912,7 +912,7 @@ Partial Public Class SalesNoteMaintenance
                     DRW.Porcen_Iva = 0
                     ' In this branch, Recargo is overwritten for each line, so the surcharge
                     ' follows the article's VAT code.
-                    TaxCalculator.GetPorcentajeIva(DRW.Iva, DRW.Porcen_Iva, Recargo)
+                    TaxCalculator.ObtenerPorcentajes(DRW.Iva, DRW.Porcen_Iva, Recargo)
                 End If
 
                 DRW.Codigo_Iva = CInt(DRW.Iva)

@@ -206,14 +206,14 @@ Partial Public Class StockSummaryBuilder
                     ' net.
                     If _Articulo.Leer(Fila.CodArticulo) Then
                         If _CodigoIVA.Leer(_Articulo.Article.Cod_IVA_Compra) Then
-                            K = Fila.Valoracion * (1 + _CodigoIVA.aikm.Iva / 100)
+                            K = Fila.Valoracion * (1 + _CodigoIVA.Cabecera.Iva / 100)
                             Fila.Valoracion = zDecimales.FPrecio(K)
                         End If
                     End If
                 Case 3
                     If _Articulo.Leer(Fila.CodArticulo) Then
                         If _CodigoIVA.Leer(_Articulo.Article.Cod_IVA_Compra) Then
-                            K = Fila.Valoracion * (1 + (_CodigoIVA.aikm.Iva + _CodigoIVA.aikm.Recargo) / 100)
+                            K = Fila.Valoracion * (1 + (_CodigoIVA.Cabecera.Iva + _CodigoIVA.Cabecera.Recargo) / 100)
                             Fila.Valoracion = zDecimales.FPrecio(K)
                         End If
                     End If
@@ -224,8 +224,8 @@ Partial Public Class StockSummaryBuilder
                         ' If the VAT code is not found, both rates stay 0, so the valuation is
                         ' only passed through zDecimales.FPrecio.
                         If _CodigoIVA.Leer(_Articulo.Article.Cod_IVA_Compra) Then
-                            ivaCompra = _CodigoIVA.aikm.Iva
-                            recargo = _CodigoIVA.aikm.Recargo
+                            ivaCompra = _CodigoIVA.Cabecera.Iva
+                            recargo = _CodigoIVA.Cabecera.Recargo
                         End If
 
                         Dim sumatorioIvaYRecargo As Decimal = ivaCompra
@@ -234,7 +234,7 @@ Partial Public Class StockSummaryBuilder
                         ' The proveedor > 0 check skips the supplier lookup when there is no
                         ' default supplier. A failed lookup means no surcharge is added.
                         Dim proveedorTieneRE As Boolean = proveedor > 0 AndAlso _Proveedores.Leer(proveedor) AndAlso
-                                                          _Proveedores.ajdy.Recargo_Equivalencia
+                                                          _Proveedores.Cabecera.Recargo_Equivalencia
 
                         If proveedorTieneRE Then sumatorioIvaYRecargo += recargo
 

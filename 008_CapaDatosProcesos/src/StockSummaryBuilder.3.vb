@@ -305,7 +305,7 @@ Partial Public Class StockSummaryBuilder
                             ' Example: valuation 100 with Iva 21 gives 100 * 1.21 = 121. If the
                             ' article or its purchase VAT code cannot be read, the valuation stays
                             ' unchanged and unrounded.
-                            valorConIva = fila.Valoracion * (1 + (tipoIva.aikm.Iva / 100))
+                            valorConIva = fila.Valoracion * (1 + (tipoIva.Cabecera.Iva / 100))
                             fila.Valoracion = CapaUtil.zDecimales.FPrecio(valorConIva)
                         End If
                     End If
@@ -316,7 +316,7 @@ Partial Public Class StockSummaryBuilder
                         If tipoIva.Leer(codIva) Then
                             ' Surcharge is always added here. Example: 100 with Iva 21 and Recargo
                             ' 5.2 gives 126.2.
-                            valorConIva = fila.Valoracion * (1 + ((tipoIva.aikm.Iva + tipoIva.aikm.Recargo) / 100))
+                            valorConIva = fila.Valoracion * (1 + ((tipoIva.Cabecera.Iva + tipoIva.Cabecera.Recargo) / 100))
                             fila.Valoracion = CapaUtil.zDecimales.FPrecio(valorConIva)
                         End If
                     End If
@@ -329,8 +329,8 @@ Partial Public Class StockSummaryBuilder
                         pctRecargo = 0
                         codIva = articulo.Article.Cod_IVA_Compra
                         If tipoIva.Leer(codIva) Then
-                            pctIva = tipoIva.aikm.Iva
-                            pctRecargo = tipoIva.aikm.Recargo
+                            pctIva = tipoIva.Cabecera.Iva
+                            pctRecargo = tipoIva.Cabecera.Recargo
                         End If
                         porcentaje = pctIva
                         ' The surcharge is added only when the default supplier code is above 0,
@@ -338,7 +338,7 @@ Partial Public Class StockSummaryBuilder
                         ' only VAT applies.
                         If articulo.Article.Proveedor_Por_Defecto > 0 Then
                             If proveedor.Leer(articulo.Article.Proveedor_Por_Defecto) Then
-                                If proveedor.ajdy.Recargo_Equivalencia Then
+                                If proveedor.Cabecera.Recargo_Equivalencia Then
                                     porcentaje = porcentaje + pctRecargo
                                 End If
                             End If

@@ -1,5 +1,5 @@
 Imports CapaDatos.DsDepartamentosTerminales
-Imports CapaDatos.VatDataSet
+Imports CapaDatos.DsIva
 Imports CapaDatos.DsSeriesTpv
 Imports CapaDatos.DsTerminales
 

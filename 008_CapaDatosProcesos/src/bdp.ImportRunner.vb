@@ -51,7 +51,7 @@ Partial Public Class ImportRunner
         '' INICIALLIZEM ELS CODIS DE IVA
         ''////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         ''////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
-        Dim vDsIvas As New VatDataSet.IvaDataTable
+        Dim vDsIvas As New DsIva.IvaDataTable
         Dim vArticle As New ArticuloMantenimiento(False, False, True, False, False, False, False, False, False, False, False)
         Dim objImpCodAlternativo As New ArticuloMantenimiento(False, False, True, False, True, False, False, False, False, False, False)
         Dim vDsAlAl As New DsArticulos.Articulos_AlternativosDataTable
@@ -62,7 +62,7 @@ Partial Public Class ImportRunner
         ' rate. The For Each with Exit For keeps the first matching row, or leaves Nothing when
         ' none matches.
         vTaula.Fill(vDsIvas, "*", "Iva", "", "Codigo", False, True, "")
-        Dim vRowIva As VatDataSet.IvaRow
+        Dim vRowIva As DsIva.IvaRow
         Dim vFiltre = "Iva='" & pCodigoIVASuperReducido & "'"
         vRowIva = Nothing
         For Each vRowIva In vDsIvas.Select(vFiltre)
@@ -638,7 +638,7 @@ Partial Public Class ImportRunner
         If My.Computer.FileSystem.DirectoryExists(vDirectory) = False Then Exit Sub
 
         Dim vTaula As New zTableAdapter
-        Dim vDsIvas As New VatDataSet.IvaDataTable
+        Dim vDsIvas As New DsIva.IvaDataTable
         ' objNumAlbC is used only to obtain new note numbers. objImpAlbC holds the note being
         ' built.
         Dim objImpAlbC As New PriceUpdater2(True, False)
@@ -681,7 +681,7 @@ Partial Public Class ImportRunner
         ''////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         ''////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         vTaula.Fill(vDsIvas, "*", "Iva", "", "Codigo", False, True, "")
-        Dim vRowIva As VatDataSet.IvaRow
+        Dim vRowIva As DsIva.IvaRow
         Dim vFiltre As String
         Dim vCodigoIvaSuperReducido As Decimal
         Dim vPorIvaSuperReducido As Decimal

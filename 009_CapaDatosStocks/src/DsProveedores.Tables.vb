@@ -426,6 +426,8 @@ Partial Public Class DsProveedores
             MyBase.Columns.Add(Me.columnCuenta_Corriente)
             Me.columnBIC = New Global.System.Data.DataColumn("BIC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnBIC)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
         End Sub
 
         Public Function NewProveedoresRow() As ProveedoresRow
