@@ -56,7 +56,7 @@ Partial Public Class ArticleImporter
         End If
 
         'Clientes
-        table = LoadFatsTable(FatsFile.Clientes, OrderByFats.CodigoCliente, 65)
+        table = LoadFatsTable(ArchivoFats.Clientes, OrderByFats.CodigoCliente, 65)
 
         ' By this point the generic client and remittance types have already been saved, even
         ' though no customers are imported.
@@ -65,7 +65,7 @@ Partial Public Class ArticleImporter
             Exit Function
         End If
 
-        AddLog("--- CLIENTES ---", 1)
+        WriteLog("--- CLIENTES ---", 1)
         ' Select() without a filter returns every row of the table.
         For Each row In table.Select
             fatsRow.Enlazar(row)
@@ -321,28 +321,28 @@ Partial Public Class ArticleImporter
                             ' The log reports the original code from field 23, not the substituted
                             ' 99.
                             customer.aghr.Forma_Pago = 99
-                            AddLog("F. Pago " & fatsRow.CampoDecimal(23, 1) & " inexistente. Se asignará F. Pago 99 al cliente " & fatsRow.CampoCodigo(1), 1)
+                            WriteLog("F. Pago " & fatsRow.CampoDecimal(23, 1) & " inexistente. Se asignará F. Pago 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Terminal_Facturar"
                             ' Terminal_Facturar is always set to 1 above. The code from field 85
                             ' appears only in this log text.
                             customer.aghr.Terminal_Facturar = 0
-                            AddLog("Terminal " & fatsRow.CampoCodigo(85) & " inexistente. Se asignará Terminal 0 al cliente " & fatsRow.CampoCodigo(1), 1)
+                            WriteLog("Terminal " & fatsRow.CampoCodigo(85) & " inexistente. Se asignará Terminal 0 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Representante"
                             customer.aghr.Representante = 99
-                            AddLog("Representante " & fatsRow.CampoCodigo(29) & " inexistente. Se asignará representante 99 al cliente " & fatsRow.CampoCodigo(1), 1)
+                            WriteLog("Representante " & fatsRow.CampoCodigo(29) & " inexistente. Se asignará representante 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Zona"
                             customer.aghr.Zona = 99
-                            AddLog("Zona " & fatsRow.CampoCodigo(15) & " inexistente. Se asignará Zona 99 al cliente " & fatsRow.CampoCodigo(1), 1)
+                            WriteLog("Zona " & fatsRow.CampoCodigo(15) & " inexistente. Se asignará Zona 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Codigo_Iva"
                             customer.aghr.Codigo_Iva = 99
-                            AddLog("Iva " & fatsRow.CampoCodigo(28) & " inexistente. Se asignará Iva 99 al cliente " & fatsRow.CampoCodigo(1), 1)
+                            WriteLog("Iva " & fatsRow.CampoCodigo(28) & " inexistente. Se asignará Iva 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Tipo_Cliente"
                             customer.aghr.Tipo_Cliente = 99
-                            AddLog("Tipo Cliente Pel. " & fatsRow.CampoCodigo(53) & " inexistente. Se asignará Tipo Cliente 99 al cliente " & fatsRow.CampoCodigo(1), 1)
+                            WriteLog("Tipo Cliente Pel. " & fatsRow.CampoCodigo(53) & " inexistente. Se asignará Tipo Cliente 99 al cliente " & fatsRow.CampoCodigo(1), 1)
                         Case "Nif"
                             ' The same message is written at both log levels 2 and 1.
-                            AddLog("Cliente " & fatsRow.CampoCodigo(1) & " no generado." & customer.CadenaExcepcion, 2)
-                            AddLog("Cliente " & fatsRow.CampoCodigo(1) & " no generado." & customer.CadenaExcepcion, 1)
+                            WriteLog("Cliente " & fatsRow.CampoCodigo(1) & " no generado." & customer.CadenaExcepcion, 2)
+                            WriteLog("Cliente " & fatsRow.CampoCodigo(1) & " no generado." & customer.CadenaExcepcion, 1)
                             ' Exit While also leaves the For Each over the errors, so no later
                             ' column is processed and the record is not saved.
                             Exit While
@@ -360,8 +360,8 @@ Partial Public Class ArticleImporter
                         ' Any column without its own case here drops the record, just as an
                         ' invalid Nif does.
                         Case Else
-                            AddLog("Cliente " & fatsRow.CampoCodigo(1) & " no generado." & customer.CadenaExcepcion, 2)
-                            AddLog("Terminal " & fatsRow.CampoCodigo(85) & " inexistente. Se asignará Terminal 0 al cliente " & fatsRow.CampoCodigo(1), 1)
+                            WriteLog("Cliente " & fatsRow.CampoCodigo(1) & " no generado." & customer.CadenaExcepcion, 2)
+                            WriteLog("Terminal " & fatsRow.CampoCodigo(85) & " inexistente. Se asignará Terminal 0 al cliente " & fatsRow.CampoCodigo(1), 1)
                             Exit While
                     End Select
                 Next

@@ -188,7 +188,7 @@ Partial Public Class ArticleImporter
                         nLinea += 1
                         dr.Lin(1).Rows.Add(Fila_StockLinea)
                     Else
-                        LogIncident("Revisar Stock inicial del artículo " & rowArtFATS.CampoCodigo(1, 0), 1)
+                        WriteLog("Revisar Stock inicial del artículo " & rowArtFATS.CampoCodigo(1, 0), 1)
                     End If
 
                 End If
@@ -206,7 +206,7 @@ Partial Public Class ArticleImporter
             If key_dr.Lin(1).Rows.Count > 0 Then
                 _progressHandler?.Invoke("Grabando Stock Inicial Almacén: " & key.ToString("0"))
                 If Not key_dr.Grabar(False, True, True, True) Then
-                    LogIncident(String.Format("ERRROR GRABANDO STOCK INICIAL DEL ALMACÉN '{0:0}' msg: {1}", key, key_dr.CadenaExcepcion), 1)
+                    WriteLog(String.Format("ERRROR GRABANDO STOCK INICIAL DEL ALMACÉN '{0:0}' msg: {1}", key, key_dr.CadenaExcepcion), 1)
                 End If
             End If
         Next

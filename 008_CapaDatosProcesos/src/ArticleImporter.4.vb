@@ -50,7 +50,7 @@ Partial Public Class ArticleImporter
             SettingsSeeder.SeedDefaults()
 
             'Grabacion de terminales
-            AddLog("--- TERMINALES ---", 1)
+            WriteLog("--- TERMINALES ---", 1)
 
             ' Pp is rebound to each terminal row. All Pp field reads below refer to the current
             ' terminal.
@@ -234,7 +234,7 @@ Partial Public Class ArticleImporter
                     ' A price row with errors is logged and skipped, so that shift has no bar
                     ' price for this terminal.
                     If (CType(tipoPrecio, DataRow)).HasErrors Then
-                        AddLog("Error Precios por Turno", 2)
+                        WriteLog("Error Precios por Turno", 2)
                     Else
                         terminal.Lin(1).Rows.Add(tipoPrecio)
                     End If
@@ -389,7 +389,7 @@ Partial Public Class ArticleImporter
                         ' A row with errors is logged and left out, but the terminal itself is
                         ' still saved.
                         If (CType(impAux, DataRow)).HasErrors Then
-                            AddLog("Error Impresoras Auxiliares", 2)
+                            WriteLog("Error Impresoras Auxiliares", 2)
                         Else
                             terminal.Lin(3).Rows.Add(impAux)
                         End If
@@ -409,7 +409,7 @@ Partial Public Class ArticleImporter
                         impAux.Ruta_Monitor_Cocina = ""
 
                         If (CType(impAux, DataRow)).HasErrors Then
-                            AddLog("Error Impresoras Auxiliares", 2)
+                            WriteLog("Error Impresoras Auxiliares", 2)
                         Else
                             terminal.Lin(3).Rows.Add(impAux)
                         End If
@@ -424,7 +424,7 @@ Partial Public Class ArticleImporter
 
                 ' If the employee row has errors, the terminal is saved with no employee lines.
                 If (CType(empleado, DataRow)).HasErrors Then
-                    AddLog("Error Empleados por terminal", 2)
+                    WriteLog("Error Empleados por terminal", 2)
                 Else
                     terminal.Lin(4).Rows.Add(empleado)
                 End If
@@ -443,81 +443,81 @@ Partial Public Class ArticleImporter
                                 ' The warehouse, local and salon references fall back to generic
                                 ' code 99 instead of being cleared.
                                 terminal.MainRow.Almacen_Salida = 99
-                                AddLog(e & " Código de Almacen: " & Pp.CampoCodigo(138, 0) & " inexistente. Se configurará código genérico 99", 1)
+                                WriteLog(e & " Código de Almacen: " & Pp.CampoCodigo(138, 0) & " inexistente. Se configurará código genérico 99", 1)
 
                             Case "Codigo_Local"
                                 terminal.MainRow.Codigo_Local = 99
-                                AddLog(e & " Código de local: " & Pp.CampoCodigo(137, 0) & " inexistente, se configurará código de local genérico 99", 1)
+                                WriteLog(e & " Código de local: " & Pp.CampoCodigo(137, 0) & " inexistente, se configurará código de local genérico 99", 1)
 
                             Case "Salon_Defecto"
                                 terminal.MainRow.Salon_Defecto = 99
-                                AddLog(e & " Código de Salon: " & Pp.CampoCodigo(9, 0) & " inexistente, se configurará código genérico 99", 1)
+                                WriteLog(e & " Código de Salon: " & Pp.CampoCodigo(9, 0) & " inexistente, se configurará código genérico 99", 1)
 
                             ' Only the first payment method is replaced with generic code 99.
                             ' Methods 2 to 10 are cleared to 0, so a terminal always keeps at
                             ' least one payment method.
                             Case "Forma_Pago1"
                                 terminal.MainRow.Forma_Pago1 = 99
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(90, 0) & " inexistente. Se configurará código genérico 99", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(90, 0) & " inexistente. Se configurará código genérico 99", 1)
 
                             Case "Forma_Pago2"
                                 terminal.MainRow.Forma_Pago2 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(91, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(91, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago3"
                                 terminal.MainRow.Forma_Pago3 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(92, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(92, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago4"
                                 terminal.MainRow.Forma_Pago4 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(93, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(93, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago5"
                                 terminal.MainRow.Forma_Pago5 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(94, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(94, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago6"
                                 terminal.MainRow.Forma_Pago6 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(95, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(95, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago7"
                                 terminal.MainRow.Forma_Pago7 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(96, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(96, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago8"
                                 terminal.MainRow.Forma_Pago8 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(97, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(97, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago9"
                                 terminal.MainRow.Forma_Pago9 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(98, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(98, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Forma_Pago10"
                                 terminal.MainRow.Forma_Pago10 = 0
-                                AddLog(e & " Forma de Pago: " & Pp.CampoCodigo(99, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Forma de Pago: " & Pp.CampoCodigo(99, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Impresora_Comprobante_Tic_Aparc"
                                 terminal.MainRow.Impresora_Comprobante_Tic_Aparc = 0
-                                AddLog(e & " Impresora " & Pp.CampoCodigo(83, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Impresora " & Pp.CampoCodigo(83, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Impresora_Cajon"
                                 terminal.MainRow.Impresora_Cajon = 0
-                                AddLog(e & " Impresora " & Pp.CampoCodigo(86, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Impresora " & Pp.CampoCodigo(86, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Impresora_Informes"
                                 terminal.MainRow.Impresora_Informes = 0
-                                AddLog(e & " Impresora " & Pp.CampoCodigo(87, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Impresora " & Pp.CampoCodigo(87, 0) & " inexistente. Se omitirá", 1)
 
                             Case "Impresora_Display"
                                 terminal.MainRow.Impresora_Display = 0
-                                AddLog(e & " Impresora " & Pp.CampoCodigo(88, 0) & " inexistente. Se omitirá", 1)
+                                WriteLog(e & " Impresora " & Pp.CampoCodigo(88, 0) & " inexistente. Se omitirá", 1)
 
                             ' Any column without a known replacement is written to both log
                             ' levels, 2 and 1, together with the validator's exception text.
                             Case Else
                                 Dim texto = String.Format("Tabla {0} código {1} no generado. Error en columna {2}: {3}", qw.Table.TableName, Pp.CampoCodigo(1, 0), qw.ColumnName, terminal.CadenaExcepcion)
-                                AddLog(texto, 2)
-                                AddLog(texto, 1)
+                                WriteLog(texto, 2)
+                                WriteLog(texto, 1)
 
                                 ' Exit Do leaves both the column loop and the retry loop. This
                                 ' terminal is then not saved, and the import goes on with the next

@@ -40,7 +40,7 @@ Partial Public Class ArticleImporter
 			Return "Error cargando información FATS de Parametros Generales"
 		End If
 
-		AddLog("--- PARAMETROS GENERALES ---", 1)
+		WriteLog("--- PARAMETROS GENERALES ---", 1)
 
 		Dim drParamG As DataRow()
 		' cParamG, drFATS and both report objects are created once above and reused for every
@@ -410,7 +410,7 @@ Partial Public Class ArticleImporter
 			While cParamG.Grabar(False, True, True, True) = False
 				For Each drColumn As DataColumn In cParamG.pTPV_Normal.GetColumnsInError
 					Dim sColumna As String = drColumn.ColumnName
-					AddLog("Parametros Generales " & drFATS.CampoCodigo(1, 0) & " no generados", 2)
+					WriteLog("Parametros Generales " & drFATS.CampoCodigo(1, 0) & " no generados", 2)
 					Exit While
 				Next drColumn
 			End While
@@ -460,7 +460,7 @@ Partial Public Class ArticleImporter
 			While cParamFidelizacionGenerales.Grabar(False, True, True, True) = False
 				For Each drColumn As DataColumn In cParamFidelizacionGenerales.pTPV_Normal.GetColumnsInError
 					Dim sColumna As String = drColumn.ColumnName
-					AddLog("Parametros de Fidelización " & drFATS.CampoCodigo(1, 0) & " no generados", 2)
+					WriteLog("Parametros de Fidelización " & drFATS.CampoCodigo(1, 0) & " no generados", 2)
 					Exit While
 				Next drColumn
 			End While
@@ -470,10 +470,10 @@ Partial Public Class ArticleImporter
 		' In this method, level 1 marks headings and reminders and level 2 marks failed records.
 		' The home delivery reminder is logged only when HasHomeDelivery returns True.
 		If AppConfiguration.HasHomeDelivery() Then
-			AddLog("Revisar Nuevos parámetros de Servicio a Domicilio en Parámetros Generales", 1)
+			WriteLog("Revisar Nuevos parámetros de Servicio a Domicilio en Parámetros Generales", 1)
 		End If
-		AddLog("Revisar Nuevos parámetros de Empresa en Parámetros Generales", 1)
-		AddLog("Revisar Nueva configuración de Fidelización y Puntos", 1)
+		WriteLog("Revisar Nuevos parámetros de Empresa en Parámetros Generales", 1)
+		WriteLog("Revisar Nueva configuración de Fidelización y Puntos", 1)
 
 		' An empty string is the success signal, and every failure path returns text.
 		Return ""

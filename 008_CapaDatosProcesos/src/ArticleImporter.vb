@@ -33,6 +33,96 @@ Partial Public Class ArticleImporter
     ''' <remarks></remarks>
     Public Event ProgressChanged As ProgressHandler
 
+    ''' <summary>
+    ''' Numbers of the FATS data files the import reads.
+    ''' </summary>
+    Public Enum ArchivoFats
+        Clientes = 56
+        Desglose_Camareros = 70
+        Empleados_de_FATS = 201
+    End Enum
+
+    ''' <summary>
+    ''' FATS key the rows of a file are read in.
+    ''' </summary>
+    Public Enum OrderByFats
+        CodigoCliente = 1
+    End Enum
+
+    ''' <summary>
+    ''' Sales departments whose articles are classed as services (Producto_Servicio 1).
+    ''' </summary>
+    Private nAbono As New List(Of Decimal)
+
+#End Region
+
+#Region " --------- Lectura FATS --------- "
+
+    ''' <summary>
+    ''' Reads a whole FATS file in the order of key pClave into a table with columns C1 to
+    ''' C(pNumCampos), as DatarowFATS reads them. Nothing when the file cannot be opened.
+    ''' </summary>
+    Private Function LoadFatsTable(ByVal pTabla As Integer, ByVal pClave As Integer, ByVal pNumCampos As Integer) As DataTable
+        Return LeerTablaFats(_fatsSource, pTabla, pClave, pNumCampos)
+    End Function
+
+    Friend Shared Function LeerTablaFats(ByVal pBase As CapaUtil.clsFatsBase, ByVal pTabla As Integer, ByVal pClave As Integer, ByVal pNumCampos As Integer) As DataTable
+        If pBase Is Nothing OrElse pTabla > pBase.MaxTablas OrElse pBase.gMax(pTabla) = 0 Then Return Nothing
+        Dim fFichero As CapaUtil.clsFatsTabla
+        Try
+            fFichero = pBase.CrearPunteroDeTabla(pTabla)
+        Catch ex As Exception
+            Return Nothing
+        End Try
+        If fFichero.ErrorFats <> 0 Then Return Nothing
+
+        Dim fDatos As New DataTable
+        For fCampo As Integer = 1 To pNumCampos
+            fDatos.Columns.Add("C" & fCampo.ToString(), GetType(String))
+        Next
+        fFichero.LeerPrimero(pClave)
+        Do While fFichero.ErrorFats = 0
+            Dim fFila As DataRow = fDatos.NewRow()
+            For fCampo As Integer = 1 To Math.Min(pNumCampos, fFichero.NumeroCampos)
+                fFila(fCampo - 1) = fFichero(fCampo)
+            Next
+            fDatos.Rows.Add(fFila)
+            fFichero.LeerSiguiente(pClave)
+        Loop
+        fFichero.CerrarTabla()
+        Return fDatos
+    End Function
+
+    ''' <summary>
+    ''' Report numbering flags, one per line of the file from index 1 ("S" is on). Nothing when
+    ''' the file does not exist.
+    ''' </summary>
+    Friend Shared Function ReadReportFlags(ByVal pFichero As String) As Boolean()
+        If Not IO.File.Exists(pFichero) Then Return Nothing
+        Dim fLineas() As String = IO.File.ReadAllLines(pFichero, Text.Encoding.GetEncoding(1252))
+        Dim fMarcas(fLineas.Length) As Boolean
+        For fIndice As Integer = 0 To fLineas.GetUpperBound(0)
+            fMarcas(fIndice + 1) = fLineas(fIndice).Trim().ToUpperInvariant() = "S"
+        Next
+        Return fMarcas
+    End Function
+
+    ''' <summary>
+    ''' True when the code was already seen; otherwise it is recorded and False is returned.
+    ''' </summary>
+    Friend Shared Function Lista_empleados_Contiene(ByVal pLista As List(Of Long), ByVal pCodigo As Long) As Boolean
+        If pLista.Contains(pCodigo) Then Return True
+        pLista.Add(pCodigo)
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Writes a line of the import log through ProgressChanged. Level 2 marks an error.
+    ''' </summary>
+    Private Sub WriteLog(ByVal pTexto As String, ByVal pNivel As Integer)
+        RaiseEvent ProgressChanged(If(pNivel >= 2, "*** ", "") & pTexto)
+    End Sub
+
 #End Region
 
 #Region " --------- Importar Tabla de Camareros --------- "
@@ -44,7 +134,7 @@ Partial Public Class ArticleImporter
     ''' <remarks></remarks>
     Public Function ImportEmployees() As String
 
-        ' These empty tables are replaced by the Tabla_Lectura results below, which are checked
+        ' These empty tables are replaced by the LoadFatsTable results below, which are checked
         ' for Nothing.
         Dim Tabla_Empleados As DataTable = New DataTable
         Dim Tabla_EmpleadosFats As DataTable = New DataTable
@@ -65,8 +155,8 @@ Partial Public Class ArticleImporter
 
         RaiseEvent ProgressChanged("Importando Tablas de Camareros...")
         'Leemos la tabla de los camareros.
-        Tabla_Empleados = Tabla_Lectura(ArchivoFats.Desglose_Camareros, 1, 15)
-        Tabla_EmpleadosFats = Tabla_Lectura(ArchivoFats.Empleados_de_FATS, 1, 16)
+        Tabla_Empleados = LoadFatsTable(ArchivoFats.Desglose_Camareros, 1, 15)
+        Tabla_EmpleadosFats = LoadFatsTable(ArchivoFats.Empleados_de_FATS, 1, 16)
 
         ' Without the waiter table nothing is imported and the message is returned. An empty
         ' string return means the whole import succeeded.
@@ -79,12 +169,12 @@ Partial Public Class ArticleImporter
             ' import. Only the employee type falls back to 99 for everyone.
             If Tabla_EmpleadosFats Is Nothing Then
                 'Si al menos la tabla de lectura no se ha creado (por ejemplo, porque no existe) pasamos de importarla.
-                Tabla_Lectura("Error al leer Tabla de Empleados, se asignará tipo genérico (código 99) a todos los empleados ", 1)
+                WriteLog("Error al leer Tabla de Empleados, se asignará tipo genérico (código 99) a todos los empleados ", 1)
                 No_Se_Carga_Presencia = True
                 '-------------------------------------------------------------------------------
             End If
 
-            Tabla_Lectura("--- EMPLEADOS ---", 1)
+            WriteLog("--- EMPLEADOS ---", 1)
 
             'Recorremos todos los camareros de la tabla.
             For Each Fila_Camareros In Tabla_Empleados.Select
@@ -315,18 +405,18 @@ Partial Public Class ArticleImporter
                                     ' Falls back to the same generic type used when the FATS type
                                     ' cannot be found.
                                     NuevoCamarero.dr.Tipo_Empleado = 99D
-                                    Tabla_Lectura("Tipo de Empleado inexistente, se asignará tipo genérico (código 99)", 1)
+                                    WriteLog("Tipo de Empleado inexistente, se asignará tipo genérico (código 99)", 1)
 
                                 Case "PassWord"
                                     ' A rejected password is replaced with 0000, and the next
                                     ' Grabar attempt uses this value.
                                     NuevoCamarero.dr.PassWord = "0000"
-                                    Tabla_Lectura("Password de Camarero incorrecto, se asignará 0000 por defecto", 1)
+                                    WriteLog("Password de Camarero incorrecto, se asignará 0000 por defecto", 1)
 
                                 Case Else
                                     ' Passes 2 instead of the 1 used for corrected values, since
                                     ' this employee is skipped.
-                                    Tabla_Lectura("Camarero " & CStr(dfatsCamarero.CampoCodigo(1, 0L)) & " no generado." & NuevoCamarero.CadenaExcepcion, 2)
+                                    WriteLog("Camarero " & CStr(dfatsCamarero.CampoCodigo(1, 0L)) & " no generado." & NuevoCamarero.CadenaExcepcion, 2)
                                     ' Any other column in error cannot be corrected, so this jump
                                     ' leaves both the For and the Do loop and moves on to the next
                                     ' employee without saving this one.

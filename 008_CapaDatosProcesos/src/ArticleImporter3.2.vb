@@ -56,7 +56,7 @@ Partial Public Class ArticleImporter3
 #End Region
 
 
-        cr = ReadSourceTable(56, 1, 86)
+        cr = LoadFatsTable(56, 1, 86)
 
         ' Nothing means the source could not be read. The function returns before writing the log
         ' header or creating any customer.

@@ -10,7 +10,7 @@ Imports CapaRecursos
 Imports Traducs.Traducs
 
 Partial Public Class ArticleImporter3
-    Private _importedDepartmentCodes As List(Of Decimal)
+    Private _importedDepartmentCodes As New List(Of Decimal)
 
     ''' <summary>
     ''' Imports every source department in two passes: first saves each one, then adds
@@ -27,7 +27,7 @@ Partial Public Class ArticleImporter3
 
         _progressCallback?.Invoke(Traduc(11940)) 'Exportando Departamentos
         ' A null table stops the import before anything is written.
-        datdpt = Me.ReadSourceTable(73, 1, 37)
+        datdpt = Me.LoadFatsTable(73, 1, 37)
         If datdpt Is Nothing Then
             Return Traduc(11941) 'Error obteniendo Art?culos.
         End If

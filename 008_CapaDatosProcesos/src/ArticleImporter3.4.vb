@@ -42,11 +42,11 @@ Partial Public Class ArticleImporter3
         Notificador.Invoke(Traducs.Traducs.Traduc(11948))
       End If
 
-      Dt_Arti = LoadSourceTable(13, 1, 223)
-      Dt_Esca = LoadSourceTable(17, 1, 8)
-      Dt_Oft2 = LoadSourceTable(14, 1, 10)
-      Dt_Oft5 = LoadSourceTable(15, 1, 9)
-      Dt_Sort = LoadSourceTable(35, 1, 7)
+      Dt_Arti = LoadFatsTable(13, 1, 223)
+      Dt_Esca = LoadFatsTable(17, 1, 8)
+      Dt_Oft2 = LoadFatsTable(14, 1, 10)
+      Dt_Oft5 = LoadFatsTable(15, 1, 9)
+      Dt_Sort = LoadFatsTable(35, 1, 7)
 
       ' All five tables are loaded before anything is written. If any comes back as Nothing, the
       ' method returns the message for the first missing one in this order, and no article is
@@ -742,10 +742,10 @@ Partial Public Class ArticleImporter3
         MiArticulo.Article.CodigoAsocBono = 0
 
         If AppConfiguration.IsOneEdition() Then
-          ' In the One edition, an article whose sales department is in ServiceDepartments gets 1
+          ' In the One edition, an article whose sales department is in _importedDepartmentCodes gets 1
           ' and any other gets 2. The check uses the department as read from the source, before
           ' the save loop may replace it with 99.
-          If ServiceDepartments.Contains(MiArticulo.Article.Cod_Depto_Venta) Then
+          If _importedDepartmentCodes.Contains(MiArticulo.Article.Cod_Depto_Venta) Then
             MiArticulo.Article.Producto_Servicio = 1
           Else
             MiArticulo.Article.Producto_Servicio = 2
@@ -1451,7 +1451,7 @@ Partial Public Class ArticleImporter3
         MiArticulo.Article.CodigoAsocBono = 0
 
         If AppConfiguration.IsOneEdition() Then
-          If ServiceDepartments.Contains(MiArticulo.Article.Cod_Depto_Venta) Then
+          If _importedDepartmentCodes.Contains(MiArticulo.Article.Cod_Depto_Venta) Then
             MiArticulo.Article.Producto_Servicio = 1
           Else
             MiArticulo.Article.Producto_Servicio = 2

@@ -47,9 +47,9 @@ Partial Public Class ArticleImporter3
 
         If Not _progressCallback Is Nothing Then _progressCallback("Importando Fastfoods...")
 
-        FFc = CargarFicheroFATS(FATSFicheros.FastFoodCabecera, 1, 10)
-        FFf = CargarFicheroFATS(FATSFicheros.FastFoodFijos, 1, 3)
-        FFv = CargarFicheroFATS(FATSFicheros.FastFoodVariables, 1, 6)
+        FFc = LoadFatsTable(FATSFicheros.FastFoodCabecera, 1, 10)
+        FFf = LoadFatsTable(FATSFicheros.FastFoodFijos, 1, 3)
+        FFv = LoadFatsTable(FATSFicheros.FastFoodVariables, 1, 6)
 
         If FFc Is Nothing Then
             Return "Error cargando información FATS de Fastfoods cabecera"
@@ -73,7 +73,7 @@ Partial Public Class ArticleImporter3
             RowFFv.Item("C1") = RowFFv.Item("C1").ToString.Substring(0, 13)
         Next
 
-        AnotarLog("--- FASTFOODS ---", 1)
+        WriteLog("--- FASTFOODS ---", 1)
 
         For Each RowFFc In FFc.Select
             CabeceraFastFood.Enlazar(RowFFc)
@@ -119,7 +119,7 @@ Partial Public Class ArticleImporter3
                 ' A row with column errors is logged and left out, and the fastfood is still saved
                 ' without it.
                 If Linea.HasErrors Then
-                    AnotarLog("Error al insertar articulo " & CabeceraFastFood.CampoCodigo(2, 0) & " de Fastfood", 1)
+                    WriteLog("Error al insertar articulo " & CabeceraFastFood.CampoCodigo(2, 0) & " de Fastfood", 1)
                 Else
                     Fastfood.Lin(1).Rows.Add(Linea)
                 End If
@@ -150,19 +150,19 @@ Partial Public Class ArticleImporter3
                         Linea.Valor_unitario = 1
                     End If
 
-                    AnotarLog("Valor Unitario del Fastfood " & Contador & "limitadas a unidades de elección", 1)
+                    WriteLog("Valor Unitario del Fastfood " & Contador & "limitadas a unidades de elección", 1)
                 End If
 
                 Linea.Importe_base = CabeceraFastFood.CampoDecimal(5, 0)
                 Linea.Importe_adicional = CabeceraFastFood.CampoDecimal(6, 0)
                 If Linea.HasErrors Then
-                    AnotarLog("Error al insertar articulo " & CabeceraFastFood.CampoCodigo(2, 0) & " de Fastfood " & Contador, 1)
+                    WriteLog("Error al insertar articulo " & CabeceraFastFood.CampoCodigo(2, 0) & " de Fastfood " & Contador, 1)
                 Else
                     Fastfood.Lin(1).Rows.Add(Linea)
                 End If
             Next
             If Not Fastfood.Grabar(False, True, True, True) Then
-                AnotarLog("Fastfood " & CabeceraFastFood.CampoCodigo(1, 0) & " no generado." & Fastfood.CadenaExcepcion, 2)
+                WriteLog("Fastfood " & CabeceraFastFood.CampoCodigo(1, 0) & " no generado." & Fastfood.CadenaExcepcion, 2)
             End If
 
             ContadorLin = 0
@@ -172,7 +172,7 @@ Partial Public Class ArticleImporter3
             If Articulos.Leer(CabeceraFastFood.CampoCodigo(1, 0)) Then
                 Articulos.Article.CodigoAsocFastFood = Contador
                 If Not Articulos.Grabar(False, True, True, True) Then
-                    AnotarLog("Artículo Fastfood " & CabeceraFastFood.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
+                    WriteLog("Artículo Fastfood " & CabeceraFastFood.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
                 End If
             End If
         Next
@@ -204,8 +204,8 @@ Partial Public Class ArticleImporter3
 
         If Not _progressCallback Is Nothing Then _progressCallback("Importando Menus...")
 
-        MEc = CargarFicheroFATS(FATSFicheros.MenuCabecera, 1, 14)
-        MEl = CargarFicheroFATS(FATSFicheros.MenuLineas, 1, 3)
+        MEc = LoadFatsTable(FATSFicheros.MenuCabecera, 1, 14)
+        MEl = LoadFatsTable(FATSFicheros.MenuLineas, 1, 3)
 
 
         If MEc Is Nothing Then
@@ -221,7 +221,7 @@ Partial Public Class ArticleImporter3
         ' menu.
         MEl.Columns.Add("Codigo")
 
-        AnotarLog("--- MENUS ---", 1)
+        WriteLog("--- MENUS ---", 1)
 
         For Each lin In MEl.Select
             CabeceraMEnu_linea.Enlazar(lin)
@@ -232,14 +232,14 @@ Partial Public Class ArticleImporter3
                 If Articulos.Leer(CabeceraMEnu_linea.CampoCodigo(2, 0)) Then
                     Articulos.Article.Es_PlatoDeMenu = True
                     If Not Articulos.Grabar(False, True, True, True) Then
-                        AnotarLog("Articulo " & CabeceraMEnu_linea.CampoCodigo(2, 0) & " incorrecto, no se importará", 1)
+                        WriteLog("Articulo " & CabeceraMEnu_linea.CampoCodigo(2, 0) & " incorrecto, no se importará", 1)
                         ' Select returns a snapshot array, so deleting inside the loop is allowed.
                         ' Deleted rows are excluded from the later per-menu Select.
                         lin.Delete()
                     End If
                     Articulos_Lleidos.Add(CabeceraMEnu_linea.CampoCodigo(2, 0))
                 Else
-                    AnotarLog("Articulo " & CabeceraMEnu_linea.CampoCodigo(2, 0) & " inexistente, no se importará", 1)
+                    WriteLog("Articulo " & CabeceraMEnu_linea.CampoCodigo(2, 0) & " inexistente, no se importará", 1)
                     lin.Delete()
                 End If
             End If
@@ -420,13 +420,13 @@ Partial Public Class ArticleImporter3
                 If Not Linea.HasErrors Then
                     Menu.Lin(1).Rows.Add(Linea)
                 Else
-                    AnotarLog("Error al insertar artículo " & CabeceraMEnu_linea.CampoCodigo(2, 0) & " de menú", 1)
+                    WriteLog("Error al insertar artículo " & CabeceraMEnu_linea.CampoCodigo(2, 0) & " de menú", 1)
                 End If
             Next
 
             ' A failed menu is logged, and its article is still looked up and linked below.
             If Not Menu.Grabar(False, True, True, True) Then
-                AnotarLog("Menú " & CabeceraMEnu.CampoCodigo(1, 0) & " no generado." & Menu.CadenaExcepcion, 2)
+                WriteLog("Menú " & CabeceraMEnu.CampoCodigo(1, 0) & " no generado." & Menu.CadenaExcepcion, 2)
             End If
 
             ContadorLin = 0
@@ -434,7 +434,7 @@ Partial Public Class ArticleImporter3
             If Articulos.Leer(CabeceraMEnu.CampoCodigo(1, 0)) Then
                 Articulos.Article.CodigoAsocMenu = Contador
                 If Not Articulos.Grabar(False, True, True, True) Then
-                    AnotarLog("Artículo Menu " & CabeceraMEnu.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
+                    WriteLog("Artículo Menu " & CabeceraMEnu.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
                 End If
             End If
         Next
@@ -464,8 +464,8 @@ Partial Public Class ArticleImporter3
 
         If Not _progressCallback Is Nothing Then _progressCallback("Importando Packs...")
 
-        PCc = CargarFicheroFATS(FATSFicheros.PackCabecera, 1, 10)
-        PCl = CargarFicheroFATS(FATSFicheros.PackLineas, 1, 8)
+        PCc = LoadFatsTable(FATSFicheros.PackCabecera, 1, 10)
+        PCl = LoadFatsTable(FATSFicheros.PackLineas, 1, 8)
 
         If PCc Is Nothing Then
             Return "Error cargando información FATS de Packs cabecera"
@@ -479,7 +479,7 @@ Partial Public Class ArticleImporter3
         ' index. This column keeps the code for the per-pack filter.
         PCl.Columns.Add("Codigo")
 
-        AnotarLog("--- PACKS ---", 1)
+        WriteLog("--- PACKS ---", 1)
 
         For Each lin In PCl.Select
             CabeceraPIp_linea.Enlazar(lin)
@@ -546,12 +546,12 @@ Partial Public Class ArticleImporter3
                 If Not linea.HasErrors Then
                     Pack.Lin(1).Rows.Add(linea)
                 Else
-                    AnotarLog("Error al insertar artículo " & CabeceraPIp_linea.CampoCodigo(2, 0) & " de packs", 1)
+                    WriteLog("Error al insertar artículo " & CabeceraPIp_linea.CampoCodigo(2, 0) & " de packs", 1)
                 End If
             Next
 
             If Not Pack.Grabar(False, True, True, True) Then
-                AnotarLog("Pack " & CabeceraPIp.CampoCodigo(1, 0) & " no generado." & Pack.CadenaExcepcion, 2)
+                WriteLog("Pack " & CabeceraPIp.CampoCodigo(1, 0) & " no generado." & Pack.CadenaExcepcion, 2)
             End If
 
             ' Line numbers restart for each pack.
@@ -562,7 +562,7 @@ Partial Public Class ArticleImporter3
             If Articulos.Leer(CabeceraPIp.CampoCodigo(1, 0)) Then
                 Articulos.Article.CodigoAsocPack = Contador
                 If Not Articulos.Grabar(False, True, True, True) Then
-                    AnotarLog("Artículo Pack " & CabeceraPIp.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
+                    WriteLog("Artículo Pack " & CabeceraPIp.CampoCodigo(1, 0) & " no generado." & Articulos.CadenaExcepcion, 2)
                 End If
             End If
         Next

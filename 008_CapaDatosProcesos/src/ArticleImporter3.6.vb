@@ -5,7 +5,7 @@ Partial Public Class ArticleImporter3
 
     ''' <summary>
     ''' Returns "" on success. Returns a message when a legacy table fails to load or the generic
-    ''' salon cannot be saved. Failures of individual salons are only written with aitr and do not
+    ''' salon cannot be saved. Failures of individual salons are only written with WriteLog and do not
     ''' stop the import.
     ''' </summary>
     Public Function ImportSalons() As String
@@ -25,9 +25,9 @@ Partial Public Class ArticleImporter3
 
         ' The callback may be Nothing; the null-conditional call then skips progress reporting.
         _progressCallback?.Invoke("Importando Tablas de Salones...")
-        salonesTable = airv(59, 1, 26)
-        plusAperturaTable = airv(5, 1, 5)
-        plusPaxTable = airv(6, 1, 5)
+        salonesTable = LoadFatsTable(59, 1, 26)
+        plusAperturaTable = LoadFatsTable(5, 1, 5)
+        plusPaxTable = LoadFatsTable(6, 1, 5)
         ' This returns before any salon is saved, so a missing table leaves nothing half-imported.
         If salonesTable Is Nothing OrElse plusAperturaTable Is Nothing OrElse plusPaxTable Is Nothing Then
             Return "Error cargando información FATS de Salones"
@@ -41,7 +41,7 @@ Partial Public Class ArticleImporter3
             paxRow("C1") = paxRow("C1").ToString.Substring(0, 2)
         Next
 
-        aitr("--- SALONES ---", 1)
+        WriteLog("--- SALONES ---", 1)
         For Each salonRow In salonesTable.Select
             fats.Enlazar(salonRow)
             _progressCallback?.Invoke("Importando Salon " & fats.CampoCodigo(1) & "...")
@@ -73,7 +73,7 @@ Partial Public Class ArticleImporter3
                 If Not priceRow.HasErrors Then
                     salones.Lin(1).Rows.Add(priceRow)
                 Else
-                    aitr("Error generando precios por turno en Salon", 2)
+                    WriteLog("Error generando precios por turno en Salon", 2)
                 End If
             Next
             'GRABO LAS RELACIONES PLUS APERTURA
@@ -97,7 +97,7 @@ Partial Public Class ArticleImporter3
                 If Not iPlusApertura.HasErrors Then
                     salones.Lin(2).Rows.Add(iPlusApertura)
                 Else
-                    aitr("Articulo " & fats.CampoCodigo(2) & " inexistente, se omitirá su importación", 1)
+                    WriteLog("Articulo " & fats.CampoCodigo(2) & " inexistente, se omitirá su importación", 1)
                 End If
             Next
 
@@ -119,7 +119,7 @@ Partial Public Class ArticleImporter3
                 If Not iPlusPaxApertura.HasErrors Then
                     salones.Lin(3).Rows.Add(iPlusPaxApertura)
                 Else
-                    aitr("Articulo " & fats.CampoCodigo(2) & " inexistente, se omitirá su importación", 1)
+                    WriteLog("Articulo " & fats.CampoCodigo(2) & " inexistente, se omitirá su importación", 1)
                 End If
             Next
             'GRABO ANTES DE DETECTAR ERRORES EN RELACIONES POSTERIORES
@@ -132,15 +132,15 @@ Partial Public Class ArticleImporter3
                 ' keep containing "SOLAPAMIENTO CON OTROS SALONES". Any other failure is only
                 ' logged and the loop moves on to the next salon.
                 If Not salones.CadenaExcepcion.Contains("SOLAPAMIENTO CON OTROS SALONES") Then
-                    aitr("Salon " & fats.CampoCodigo(1) & " no generado." & salones.CadenaExcepcion, 2)
+                    WriteLog("Salon " & fats.CampoCodigo(1) & " no generado." & salones.CadenaExcepcion, 2)
                 Else
-                    aitr("Solapamiento en el salon " & fats.CampoCodigo(1) & " rango cambiado a Mesa Inicial 0, Mesa Final 0", 1)
+                    WriteLog("Solapamiento en el salon " & fats.CampoCodigo(1) & " rango cambiado a Mesa Inicial 0, Mesa Final 0", 1)
                     ' There is a single retry with range 0 to 0. If the second save also fails,
                     ' that is logged and the salon is not created.
                     salones.ajnn.Mesa_Inicial = 0
                     salones.ajnn.Mesa_Final = 0
                     If Not salones.Grabar(False, True, True, True) Then
-                        aitr("Salon " & fats.CampoCodigo(1) & " no generado." & salones.CadenaExcepcion, 2)
+                        WriteLog("Salon " & fats.CampoCodigo(1) & " no generado." & salones.CadenaExcepcion, 2)
                     End If
                 End If
             End If

@@ -31,9 +31,9 @@ Partial Public Class ArticleImporter3
         _progressCallback?.Invoke("Importando Tablas de Terminales...")
         ' If any of the three source tables fails to load, the function returns its message before
         ' anything is imported.
-        tablaTerminales = airv(60, 1, 225)
-        tablaParametros = airv(41, 1, 133)
-        tablaSalones = airv(59, 1, 26)
+        tablaTerminales = LoadFatsTable(60, 1, 225)
+        tablaParametros = LoadFatsTable(41, 1, 133)
+        tablaSalones = LoadFatsTable(59, 1, 26)
         If tablaTerminales Is Nothing Then
             Return "Error cargando información FATS de Terminales"
         ElseIf tablaParametros Is Nothing Then
@@ -55,7 +55,7 @@ Partial Public Class ArticleImporter3
             ' Shifts are loaded once and reused for every terminal's price rows.
             adaptador.Fill(turnos, "Codigo,Descripcion", "Turnos", "", "", False, True, "")
             SettingsSeeder.atnx()
-            aitr("--- TERMINALES ---", 1)
+            WriteLog("--- TERMINALES ---", 1)
             Dim filasTerminales() As DataRow = tablaTerminales.Select()
             For indice = 0 To filasTerminales.Length - 1
                 filaTerminal = filasTerminales(indice)
@@ -187,7 +187,7 @@ Partial Public Class ArticleImporter3
                             Dim nombreColumna = columna.ColumnName
                             If nombreColumna = "Tipo_Iva" Then
                                 serieBarra.vrc.Tipo_Iva = 99
-                                aitr(nombreSerie & " Código de Iva Tickets Barra: " & CStr(terminalFats.CampoCodigo(6, 0)) & " inexistente, se configurará código genérico 99", 1)
+                                WriteLog(nombreSerie & " Código de Iva Tickets Barra: " & CStr(terminalFats.CampoCodigo(6, 0)) & " inexistente, se configurará código genérico 99", 1)
                             End If
                         Next
                     Loop
@@ -211,7 +211,7 @@ Partial Public Class ArticleImporter3
                                 Dim nombreColumna = columna.ColumnName
                                 If nombreColumna = "Tipo_Iva" Then
                                     serieMesa.vrc.Tipo_Iva = 99
-                                    aitr(nombreSerie & " Código de Iva Tickets Mesa: " & CStr(terminalFats.CampoCodigo(9, 0)) & " inexistente, se configurará código genérico 99", 1)
+                                    WriteLog(nombreSerie & " Código de Iva Tickets Mesa: " & CStr(terminalFats.CampoCodigo(9, 0)) & " inexistente, se configurará código genérico 99", 1)
                                 End If
                             Next
                         Loop
@@ -358,7 +358,7 @@ Partial Public Class ArticleImporter3
                     End If
                     tipoPrecio.Hora_Feliz = False
                     If tipoPrecio.HasErrors Then
-                        aitr("Error Precios por Turno", 2)
+                        WriteLog("Error Precios por Turno", 2)
                     Else
                         terminal.Lin(1).Rows.Add(tipoPrecio)
                     End If
@@ -504,7 +504,7 @@ Partial Public Class ArticleImporter3
                             impresoraAux.Ruta_Monitor_Cocina = ""
                         End If
                         If impresoraAux.HasErrors Then
-                            aitr("Error Impresoras Auxiliares", 2)
+                            WriteLog("Error Impresoras Auxiliares", 2)
                         Else
                             terminal.Lin(3).Rows.Add(impresoraAux)
                         End If
@@ -520,7 +520,7 @@ Partial Public Class ArticleImporter3
                         impresoraAux.Diseno = ""
                         impresoraAux.Ruta_Monitor_Cocina = ""
                         If impresoraAux.HasErrors Then
-                            aitr("Error Impresoras Auxiliares", 2)
+                            WriteLog("Error Impresoras Auxiliares", 2)
                         Else
                             terminal.Lin(3).Rows.Add(impresoraAux)
                         End If
@@ -566,7 +566,7 @@ Partial Public Class ArticleImporter3
                                 impresoraAux.Ruta_Monitor_Cocina = ""
                             End If
                             If impresoraAux.HasErrors Then
-                                aitr("Error Impresoras Auxiliares", 2)
+                                WriteLog("Error Impresoras Auxiliares", 2)
                             Else
                                 terminal.Lin(3).Rows.Add(impresoraAux)
                             End If
@@ -582,7 +582,7 @@ Partial Public Class ArticleImporter3
                             impresoraAux.Diseno = ""
                             impresoraAux.Ruta_Monitor_Cocina = ""
                             If impresoraAux.HasErrors Then
-                                aitr("Error Impresoras Auxiliares", 2)
+                                WriteLog("Error Impresoras Auxiliares", 2)
                             Else
                                 terminal.Lin(3).Rows.Add(impresoraAux)
                             End If
@@ -598,7 +598,7 @@ Partial Public Class ArticleImporter3
                         empleado.Linea = lineaEmpleado
                         empleado.Empleado = terminalFats.CampoCodigo(campo, 0)
                         If empleado.HasErrors Then
-                            aitr("Error Empleados por terminal", 2)
+                            WriteLog("Error Empleados por terminal", 2)
                         Else
                             terminal.Lin(4).Rows.Add(empleado)
                         End If
@@ -616,56 +616,56 @@ Partial Public Class ArticleImporter3
                         Select Case nombreError
                             Case "Almacen_Salida"
                                 terminal.akaw.Almacen_Salida = 99
-                                aitr(textoTerminal & " Código de Almacen: " & CStr(terminalFats.CampoCodigo(138, 0)) & " inexistente. Se configurará código genérico 99", 1)
+                                WriteLog(textoTerminal & " Código de Almacen: " & CStr(terminalFats.CampoCodigo(138, 0)) & " inexistente. Se configurará código genérico 99", 1)
                             Case "Codigo_Local"
                                 terminal.akaw.Codigo_Local = 99
-                                aitr(textoTerminal & " Código de local: " & CStr(terminalFats.CampoCodigo(137, 0)) & " inexistente, se configurará código de local genérico 99", 1)
+                                WriteLog(textoTerminal & " Código de local: " & CStr(terminalFats.CampoCodigo(137, 0)) & " inexistente, se configurará código de local genérico 99", 1)
                             Case "Forma_Pago1"
                                 terminal.akaw.Forma_Pago1 = 99
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(90, 0)) & " inexistente. Se configurará código genérico 99", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(90, 0)) & " inexistente. Se configurará código genérico 99", 1)
                             Case "Forma_Pago2"
                                 terminal.akaw.Forma_Pago2 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(91, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(91, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago3"
                                 terminal.akaw.Forma_Pago3 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(92, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(92, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago4"
                                 terminal.akaw.Forma_Pago4 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(93, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(93, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago5"
                                 terminal.akaw.Forma_Pago5 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(94, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(94, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago6"
                                 terminal.akaw.Forma_Pago6 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(95, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(95, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago7"
                                 terminal.akaw.Forma_Pago7 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(96, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(96, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago8"
                                 terminal.akaw.Forma_Pago8 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(97, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(97, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago9"
                                 terminal.akaw.Forma_Pago9 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(98, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(98, 0)) & " inexistente. Se omitirá", 1)
                             Case "Forma_Pago10"
                                 terminal.akaw.Forma_Pago10 = 0
-                                aitr(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(99, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Forma de Pago: " & CStr(terminalFats.CampoCodigo(99, 0)) & " inexistente. Se omitirá", 1)
                             Case "Impresora_Cajon"
                                 terminal.akaw.Impresora_Cajon = 0
-                                aitr(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(86, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(86, 0)) & " inexistente. Se omitirá", 1)
                             Case "Impresora_Informes"
                                 terminal.akaw.Impresora_Informes = 0
-                                aitr(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(87, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(87, 0)) & " inexistente. Se omitirá", 1)
                             Case "Impresora_Display"
                                 terminal.akaw.Impresora_Display = 0
-                                aitr(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(88, 0)) & " inexistente. Se omitirá", 1)
+                                WriteLog(textoTerminal & " Impresora " & CStr(terminalFats.CampoCodigo(88, 0)) & " inexistente. Se omitirá", 1)
                             ' Any other column in error has no fallback. The message is logged at
                             ' levels 2 and 1, and Exit Do leaves the retry loop, so this terminal
                             ' is not saved and the import moves on to the next one.
                             Case Else
                                 Dim mensaje = $"Tabla {columnaError.Table.TableName} código {terminalFats.CampoCodigo(1, 0)} no generado. Error en columna {columnaError.ColumnName}: {terminal.CadenaExcepcion}"
-                                aitr(mensaje, 2)
-                                aitr(mensaje, 1)
+                                WriteLog(mensaje, 2)
+                                WriteLog(mensaje, 1)
                                 Exit Do
                         End Select
                     Next
@@ -678,7 +678,7 @@ Partial Public Class ArticleImporter3
                                 Dim nombreColumnaSerie = columnaSerie.ColumnName
                                 Select Case nombreColumnaSerie
                                     Case "Impresora"
-                                        aitr(textoTerminal & " Impresora " & CStr(filaSerie.Impresora) & " inexistente. Se omitirá", 1)
+                                        WriteLog(textoTerminal & " Impresora " & CStr(filaSerie.Impresora) & " inexistente. Se omitirá", 1)
                                         filaSerie.Impresora = 0
                                 End Select
                             Next

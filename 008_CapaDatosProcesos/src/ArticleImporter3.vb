@@ -14,6 +14,21 @@ Partial Public Class ArticleImporter3
     Dim ClsEncripta_PassWord_Factory As CapaUtil.zClsEncriptacion
     Dim Impuestos_Incluidos_En_Precios As String
     Dim _progressCallback As ProgressHandler
+
+    ''' <summary>
+    ''' Reads a whole FATS file in key order into a table with columns C1 to C(pNumCampos).
+    ''' Nothing when the file cannot be opened.
+    ''' </summary>
+    Private Function LoadFatsTable(ByVal pTabla As Integer, ByVal pClave As Integer, ByVal pNumCampos As Integer) As DataTable
+        Return ArticleImporter.LeerTablaFats(_fatsBase, pTabla, pClave, pNumCampos)
+    End Function
+
+    ''' <summary>
+    ''' Writes a line of the import log through the progress callback. Level 2 marks an error.
+    ''' </summary>
+    Private Sub WriteLog(ByVal pTexto As String, ByVal pNivel As Integer)
+        _progressCallback?.Invoke(If(pNivel >= 2, "*** ", "") & pTexto)
+    End Sub
     '---------------------------------------------------------------------------------------------------
     '---------------------------------------------------------------------------------------------------
     '---------------------------------------------------------------------------------------------------
@@ -39,8 +54,8 @@ Partial Public Class ArticleImporter3
 
         _progressCallback?.Invoke(Traducs.Traducs.Traduc(8269))
 
-        oDtHaRmCab = airv(70, 1, 51)
-        oDtHaRmPerfilesGastro = airv(201, 1, 16)
+        oDtHaRmCab = LoadFatsTable(70, 1, 51)
+        oDtHaRmPerfilesGastro = LoadFatsTable(201, 1, 16)
 
         ' A missing employee table stops the import. A missing profile table only sends every
         ' employee to the generic type 99.
@@ -55,21 +70,21 @@ Partial Public Class ArticleImporter3
         '==================================================================================================================================================================================================
 
         If oDtHaRmPerfilesGastro Is Nothing Then
-            aitr("Error al leer Tabla de Empleados, se asignará tipo genérico (código 99) a todos los empleados ", 1)
+            WriteLog("Error al leer Tabla de Empleados, se asignará tipo genérico (código 99) a todos los empleados ", 1)
             default_Perfiles = True
         End If
 
         ' Source image paths are reduced to their file name and put under this folder prefix.
         Campo_Ruta_Imagenes_Partial = "@\Plus\"
-        aitr("--- EMPLEADOS ---", 1)
+        WriteLog("--- EMPLEADOS ---", 1)
 
-        ' Rows for which aitp returns True are skipped without a log entry.
+        ' Rows whose code was already seen are skipped without a log entry.
         For Each oDrRowHaRmCab In oDtHaRmCab.Select
             oDcFields.Enlazar(oDrRowHaRmCab)
             '
             _progressCallback?.Invoke("Importando Camarero " & oDcFields.CampoCodigo(1) & "...")
             '
-            If Not aitp(aCodigosEmpleados, oDcFields.CampoCodigo(1)) Then
+            If Not ArticleImporter.Lista_empleados_Contiene(aCodigosEmpleados, oDcFields.CampoCodigo(1)) Then
                 '
                 ocCamarero.Nuevo(oDcFields.CampoCodigo(1))
                 '
@@ -312,12 +327,12 @@ Partial Public Class ArticleImporter3
 
                             Case "Tipo_Empleado"
                                 ocCamarero.ahwa.Tipo_Empleado = 99
-                                aitr("Tipo de Empleado inexistente, se asignará tipo genérico (código 99)", 1)
+                                WriteLog("Tipo de Empleado inexistente, se asignará tipo genérico (código 99)", 1)
                             Case "PassWord"
                                 ocCamarero.ahwa.PassWord = "0000"
-                                aitr("Password de Camarero incorrecto, se asignará 0000 por defecto", 1)
+                                WriteLog("Password de Camarero incorrecto, se asignará 0000 por defecto", 1)
                             Case Else
-                                aitr("Camarero " & oDcFields.CampoCodigo(1) & " no generado." & ocCamarero.CadenaExcepcion, 2)
+                                WriteLog("Camarero " & oDcFields.CampoCodigo(1) & " no generado." & ocCamarero.CadenaExcepcion, 2)
                                 ' Leaves both the column loop and the retry loop and continues
                                 ' with the next source row.
                                 GoTo Siguiente
@@ -404,7 +419,7 @@ Siguiente:
         _progressCallback?.Invoke(Traducs.Traducs.Traduc(11933))
         ' The line table is loaded before the client table because each client looks up its lines
         ' while it is built.
-        oDtlClientesSDOGastro = airv(81, 1, 10)
+        oDtlClientesSDOGastro = LoadFatsTable(81, 1, 10)
 
         If oDtlClientesSDOGastro Is Nothing Then
             ImportClients = Traducs.Traducs.Traduc(11934)
@@ -429,7 +444,7 @@ Siguiente:
 
         '
         _progressCallback?.Invoke(Traducs.Traducs.Traduc(11935))
-        oDtClientesSDOGastro = airv(56, 1, 86)
+        oDtClientesSDOGastro = LoadFatsTable(56, 1, 86)
 
         ' Both missing tables report the same message.
         If oDtClientesSDOGastro Is Nothing Then
@@ -437,7 +452,7 @@ Siguiente:
             Exit Function
         End If
 
-        aitr("--- CLIENTES SDO---", 1)
+        WriteLog("--- CLIENTES SDO---", 1)
         Dim ocClienteSDO As New ClientEditor
         Dim oDcPlus_GP_ClienteSDO_Gastro As New DatarowFATS
         For Each oDrPlus_GP_ClienteSDO_Gastro In oDtClientesSDOGastro.Select
@@ -539,7 +554,7 @@ Siguiente:
                 End If
 
                 For Each Columna As System.Data.DataColumn In Columnas_Mal
-                    aitr("Cliente SDO " & oDcPlus_GP_ClienteSDO_Gastro.CampoCodigo(1) & " no generado." & ocClienteSDO.CadenaExcepcion, 2)
+                    WriteLog("Cliente SDO " & oDcPlus_GP_ClienteSDO_Gastro.CampoCodigo(1) & " no generado." & ocClienteSDO.CadenaExcepcion, 2)
                     ' The jump happens on the first bad column, so each rejected client is logged
                     ' once.
                     GoTo Siguiente

@@ -91,7 +91,7 @@ Partial Public Class ArticleImporter3
 
             ' The file is read again for every record. When it returns Nothing, every report flag
             ' falls back to False in the Else branch.
-            Dim informes() As Boolean = ReadReportFlags(_rutaImportacion & "\NumeracionInformes.txt")
+            Dim informes() As Boolean = ArticleImporter.ReadReportFlags(_rutaImportacion & "\NumeracionInformes.txt")
             If informes IsNot Nothing Then
                 ' The indices are positions in the flag array and are not contiguous. For example,
                 ' 65 feeds Seguimiento_Articulo while 17 is never read. The array must hold at

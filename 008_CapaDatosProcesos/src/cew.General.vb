@@ -57,14 +57,14 @@ Partial Public Class ArticleImporter
         _progressHandler?.Invoke("Importando Tablas de Articulos...")
 
         'El 13 es la tabla de Artículos
-        TArticulos_FATS = Importar_Tabla_FATS_a_Datatable(13, 1, 134)
+        TArticulos_FATS = LoadFatsTable(13, 1, 134)
         ' The last argument matches the highest column read from that table below. It is 134 for
         ' articles (Precio_Modificable), 8 for recipe lines, 9 for agreed prices (the end date), 7
         ' for alternative codes, and 71 for TyC (price column 20+51).
-        TArticulosEscandallos_FATS = Importar_Tabla_FATS_a_Datatable(17, 1, 8)
-        TArticulosPrecios_FATS = Importar_Tabla_FATS_a_Datatable(15, 1, 9)
-        TArticulosRefProveedor_FATS = Importar_Tabla_FATS_a_Datatable(35, 1, 7)
-        TartiuclosTyc_FATS = Importar_Tabla_FATS_a_Datatable(110, 1, 71)
+        TArticulosEscandallos_FATS = LoadFatsTable(17, 1, 8)
+        TArticulosPrecios_FATS = LoadFatsTable(15, 1, 9)
+        TArticulosRefProveedor_FATS = LoadFatsTable(35, 1, 7)
+        TartiuclosTyc_FATS = LoadFatsTable(110, 1, 71)
 
         ' All five loads have run before any is checked. A Nothing returns a message before
         ' anything is written, because the generic brand and type are only created further down.
@@ -147,7 +147,7 @@ Partial Public Class ArticleImporter
         End If
 
         'Importamos Articulos sin escandallos
-        TextoRichEdit("--- ARTÍCULOS ---", 1)
+        WriteLog("--- ARTÍCULOS ---", 1)
         ' Column C8 splits the articles into two passes. This first pass takes those not marked
         ' 'S'; the second takes those marked 'S', which are the only ones whose recipe lines are
         ' read. Recipe lines name other articles by code, so plain articles used as components are
@@ -584,7 +584,7 @@ Partial Public Class ArticleImporter
                 drPreP.Fecha_Inicial = DrFatsLinPre.CampoFecha(8)
                 drPreP.Fecha_Final = DrFatsLinPre.CampoFecha(9, zSQL.FechaMaxima)
                 If drPreP.HasErrors Then
-                    TextoRichEdit("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
+                    WriteLog("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
                 Else
                     Art.Lin(4).Rows.Add(drPreP)
                 End If
@@ -627,7 +627,7 @@ Partial Public Class ArticleImporter
                 End If
 
                 If drRef.HasErrors Then
-                    TextoRichEdit("Revisar Líneas de Códigos Alternativos del artículo " & DrFats.CampoCodigo(1), 1)
+                    WriteLog("Revisar Líneas de Códigos Alternativos del artículo " & DrFats.CampoCodigo(1), 1)
                 Else
                     Art.Lin(5).Rows.Add(drRef)
                 End If
@@ -670,7 +670,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision4 = Art.Article.Por_Comision4
                     drTarifa.Comision5 = Art.Article.Por_Comision5
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 1 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 1 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -702,7 +702,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 2 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 2 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -734,7 +734,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 3 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 3 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -766,7 +766,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 4 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 4 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -800,7 +800,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 5 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 5 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -849,7 +849,7 @@ Partial Public Class ArticleImporter
                         DrTycDef.IdLinea = Material
                         FilasM += 1
                         If DrTycDef.HasErrors Then
-                            TextoRichEdit("Revisar Líneas de Talla y Color del artículo " & DrFats.CampoCodigo(1), 1)
+                            WriteLog("Revisar Líneas de Talla y Color del artículo " & DrFats.CampoCodigo(1), 1)
                         Else
                             Art.Lin(7).Rows.Add(DrTycDef)
                         End If
@@ -873,7 +873,7 @@ Partial Public Class ArticleImporter
                         DrTycDef.IdLinea = Medida
                         Filas += 1
                         If DrTycDef.HasErrors Then
-                            TextoRichEdit("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
+                            WriteLog("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
                         Else
                             Art.Lin(7).Rows.Add(DrTycDef)
                         End If
@@ -925,7 +925,7 @@ Partial Public Class ArticleImporter
                         DrTyc.CodigoAlternativoBDP = CodGrafTyC + 1
                         CodGrafTyC += 1
                         If DrTyc.HasErrors Then
-                            TextoRichEdit("Revisar Líneas de Precios TyC del artículo " & DrFats.CampoCodigo(1), 1)
+                            WriteLog("Revisar Líneas de Precios TyC del artículo " & DrFats.CampoCodigo(1), 1)
                         Else
                             Art.Lin(8).Rows.Add(DrTyc)
                         End If
@@ -1139,44 +1139,44 @@ Partial Public Class ArticleImporter
                             ' IVA, family, subfamily and department fall back to code 99.
                             ' Maxipantalla and the default supplier fall back to 0.
                             Case "Cod_IVA_Compra"
-                                TextoRichEdit("Código de Iva Compra " & DrFats.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de Iva Compra " & DrFats.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.Cod_IVA_Compra = 99
                                 Continue For
                             Case "Codigo_IVA_Venta"
-                                TextoRichEdit("Código de Iva Venta  " & DrFats.CampoCodigo(67) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de Iva Venta  " & DrFats.CampoCodigo(67) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.Codigo_IVA_Venta = 99
                                 Continue For
                             Case "Codigo_Maxipantalla_Asoc_Combinado"
-                                TextoRichEdit("Código de Maxipantalla  " & DrFats.CampoCodigo(132) & " inexistente, se configurará codigo 0", 1)
+                                WriteLog("Código de Maxipantalla  " & DrFats.CampoCodigo(132) & " inexistente, se configurará codigo 0", 1)
                                 Art.Article.Codigo_Maxipantalla_Asoc_Combinado = 0
                                 Continue For
                             Case "CodFamilia"
-                                TextoRichEdit("Código de Familia  " & DrFats.CampoCodigo(3) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de Familia  " & DrFats.CampoCodigo(3) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.CodFamilia = 99
                                 Continue For
                             Case "CodSubfamilia"
-                                TextoRichEdit("Código de SubFamilia  " & DrFats.CampoCodigo(4) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de SubFamilia  " & DrFats.CampoCodigo(4) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.CodSubfamilia = 99
                                 Continue For
                             Case "Proveedor_Por_Defecto"
-                                TextoRichEdit("Código de Proveedor  " & DrFats.CampoCodigo(135) & " inexistente. No se configurará", 1)
+                                WriteLog("Código de Proveedor  " & DrFats.CampoCodigo(135) & " inexistente. No se configurará", 1)
                                 Art.Article.Proveedor_Por_Defecto = 0
                                 Continue For
                             Case "Cod_Depto_Venta"
-                                TextoRichEdit("Código de Departamento  " & DrFats.CampoCodigo(40) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de Departamento  " & DrFats.CampoCodigo(40) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.Cod_Depto_Venta = 99
                                 Continue For
                             Case "Articulo_TyC"
                                 Continue For
                             Case "Temporada"
-                                TextoRichEdit("Temporada  " & DrFats.CampoString(39, 4) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Temporada  " & DrFats.CampoString(39, 4) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.Temporada = "1"
                                 Continue For
                             Case Else
                                 Dim m As String
                                 m = String.Format("Tabla {0} código {1} no generado. Error en columna {2}: {3}", New Object() {dc.Table.TableName, DrFats.CampoCodigo(1), dc.ColumnName, Art.CadenaExcepcion})
-                                TextoRichEdit(m, 2)
-                                TextoRichEdit(m, 1)
+                                WriteLog(m, 2)
+                                WriteLog(m, 1)
                                 Exit Do
                         End Select
                     Next
@@ -1297,7 +1297,7 @@ Partial Public Class ArticleImporter
                     drEsc.Total_A_PMC = DrFatsLinEsc.CampoDecimal(7)
                     drEsc.Total_A_UPC = DrFatsLinEsc.CampoDecimal(8)
                     If drEsc.HasErrors Then
-                        TextoRichEdit("Revisar Escandallos del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Escandallos del artículo " & DrFats.CampoCodigo(1), 1)
                         ' Taking the count back keeps Linea consecutive among the lines actually
                         ' added. It also leaves FilasEsc equal to the number of lines added, which
                         ' the save handler below reads.
@@ -1674,7 +1674,7 @@ Partial Public Class ArticleImporter
                 drPreP.Fecha_Inicial = DrFatsLinPre.CampoFecha(8)
                 drPreP.Fecha_Final = DrFatsLinPre.CampoFecha(9, zSQL.FechaMaxima)
                 If drPreP.HasErrors Then
-                    TextoRichEdit("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
+                    WriteLog("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
                 Else
                     Art.Lin(4).Rows.Add(drPreP)
                 End If
@@ -1711,7 +1711,7 @@ Partial Public Class ArticleImporter
                 End If
 
                 If drRef.HasErrors Then
-                    TextoRichEdit("Revisar Líneas de Códigos Alternativos del artículo " & DrFats.CampoCodigo(1), 1)
+                    WriteLog("Revisar Líneas de Códigos Alternativos del artículo " & DrFats.CampoCodigo(1), 1)
                 Else
                     Art.Lin(5).Rows.Add(drRef)
                 End If
@@ -1746,7 +1746,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision4 = Art.Article.Por_Comision4
                     drTarifa.Comision5 = Art.Article.Por_Comision5
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 1 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 1 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -1778,7 +1778,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 2 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 2 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -1810,7 +1810,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 3 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 3 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -1842,7 +1842,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 4 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 4 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -1876,7 +1876,7 @@ Partial Public Class ArticleImporter
                     drTarifa.Comision5 = Art.Article.Por_Comision5
 
                     If drTarifa.HasErrors Then
-                        TextoRichEdit("Revisar Tarifa 5 del artículo " & DrFats.CampoCodigo(1), 1)
+                        WriteLog("Revisar Tarifa 5 del artículo " & DrFats.CampoCodigo(1), 1)
                     Else
                         Art.Lin(6).Rows.Add(drTarifa)
                     End If
@@ -1916,7 +1916,7 @@ Partial Public Class ArticleImporter
                         DrTycDef.IdLinea = Material
                         FilasM += 1
                         If DrTycDef.HasErrors Then
-                            TextoRichEdit("Revisar Líneas de Talla y Color del artículo " & DrFats.CampoCodigo(1), 1)
+                            WriteLog("Revisar Líneas de Talla y Color del artículo " & DrFats.CampoCodigo(1), 1)
                         Else
                             Art.Lin(7).Rows.Add(DrTycDef)
                         End If
@@ -1936,7 +1936,7 @@ Partial Public Class ArticleImporter
                         DrTycDef.IdLinea = Medida
                         Filas += 1
                         If DrTycDef.HasErrors Then
-                            TextoRichEdit("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
+                            WriteLog("Revisar Líneas de Precios pactados del artículo " & DrFats.CampoCodigo(1), 1)
                         Else
                             Art.Lin(7).Rows.Add(DrTycDef)
                         End If
@@ -1971,7 +1971,7 @@ Partial Public Class ArticleImporter
                         CodGrafTyC += 1
 
                         If DrTyc.HasErrors Then
-                            TextoRichEdit("Revisar Líneas de Precios TyC del artículo " & DrFats.CampoCodigo(1), 1)
+                            WriteLog("Revisar Líneas de Precios TyC del artículo " & DrFats.CampoCodigo(1), 1)
                         Else
                             Art.Lin(8).Rows.Add(DrTyc)
                         End If
@@ -2169,15 +2169,15 @@ Partial Public Class ArticleImporter
                     For Each dc As DataColumn In DaC
                         Select Case dc.ColumnName
                             Case "Cod_IVA_Compra"
-                                TextoRichEdit("Código de Iva Compra " & DrFats.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de Iva Compra " & DrFats.CampoCodigo(19) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.Cod_IVA_Compra = 99
                                 Continue For
                             Case "Codigo_IVA_Venta"
-                                TextoRichEdit("Código de Iva Venta  " & DrFats.CampoCodigo(67) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de Iva Venta  " & DrFats.CampoCodigo(67) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.Codigo_IVA_Venta = 99
                                 Continue For
                             Case "Codigo_Maxipantalla_Asoc_Combinado"
-                                TextoRichEdit("Código de Maxipantalla  " & DrFats.CampoCodigo(132) & " inexistente, se configurará codigo 0", 1)
+                                WriteLog("Código de Maxipantalla  " & DrFats.CampoCodigo(132) & " inexistente, se configurará codigo 0", 1)
                                 Art.Article.Codigo_Maxipantalla_Asoc_Combinado = 0
                                 Continue For
                             Case "Es_Escandallado"
@@ -2194,7 +2194,7 @@ Partial Public Class ArticleImporter
                                     Else
                                         Art.Article.Uds_Escandalladas = 1
                                     End If
-                                    TextoRichEdit("Revisar escandallo del artículo " & DrFats.CampoCodigo(1), 1)
+                                    WriteLog("Revisar escandallo del artículo " & DrFats.CampoCodigo(1), 1)
                                     Continue For
                                 End If
                             ' An error on Uds_Escandalladas gets no change of its own; only the
@@ -2202,22 +2202,22 @@ Partial Public Class ArticleImporter
                             Case "Uds_Escandalladas"
                                 Continue For
                             Case "CodFamilia"
-                                TextoRichEdit("Código de Familia  " & DrFats.CampoCodigo(3) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de Familia  " & DrFats.CampoCodigo(3) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.CodFamilia = 99
                                 Continue For
                             Case "CodSubfamilia"
-                                TextoRichEdit("Código de SubFamilia  " & DrFats.CampoCodigo(4) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Código de SubFamilia  " & DrFats.CampoCodigo(4) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.CodSubfamilia = 99
                                 Continue For
                             Case "Temporada"
-                                TextoRichEdit("Temporada  " & DrFats.CampoString(39, 4) & " inexistente. Se configurará código 99", 1)
+                                WriteLog("Temporada  " & DrFats.CampoString(39, 4) & " inexistente. Se configurará código 99", 1)
                                 Art.Article.Temporada = "99"
                                 Continue For
                             Case Else
                                 Dim m As String
                                 m = String.Format("Tabla {0} código {1} no generado. Error en columna {2}: {3}", New Object() {dc.Table.TableName, DrFats.CampoCodigo(1), dc.ColumnName, Art.CadenaExcepcion})
-                                TextoRichEdit(m, 2)
-                                TextoRichEdit(m, 1)
+                                WriteLog(m, 2)
+                                WriteLog(m, 1)
                                 Exit Do
                         End Select
                     Next
@@ -2229,7 +2229,7 @@ Partial Public Class ArticleImporter
         Next DrGral
 
         ' Written once, after both passes; it is not reached when a save returned early.
-        TextoRichEdit("Se ha asignado un Perfil de Comentarios genérico a todos los artículos", 1)
+        WriteLog("Se ha asignado un Perfil de Comentarios genérico a todos los artículos", 1)
 
         ' An empty result means both passes ran to the end; any other returned text is an error
         ' message.
