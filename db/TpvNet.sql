@@ -1476,6 +1476,22 @@ CREATE TABLE [dbo].[Camareros_ExtrasControlPresencia] (
 )
 GO
 
+CREATE TABLE [dbo].[CambiosIVA_Lineas] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Nlinea] decimal(5, 0) NOT NULL,
+    [Codigo_Iva] decimal(3, 0) NULL,
+    [Iva] decimal(5, 2) NULL,
+    [Recargo] decimal(5, 2) NULL,
+    [Codigo_IvaNuevo] decimal(3, 0) NULL,
+    [IvaNuevo] decimal(5, 2) NULL,
+    [RecargoNuevo] decimal(5, 2) NULL,
+    [Aumento] decimal(5, 2) NULL,
+    [Redondear] decimal(14, 5) NULL,
+    [PorExceso] bit NULL,
+    CONSTRAINT [PK_CambiosIVA_Lineas] PRIMARY KEY ([Codigo], [Nlinea])
+)
+GO
+
 CREATE TABLE [dbo].[CartaElectronica_Alergias] (
     [Codigo] decimal(5, 0) NOT NULL,
     [Descripcion_Idioma1] varchar(255) NULL,
@@ -5959,6 +5975,13 @@ CREATE TABLE [dbo].[Perfil_Suplementos_Lineas] (
     [SumarPrecioAlAnyadir] bit NULL,
     [RestarPrecioAlQuitar] bit NULL,
     CONSTRAINT [PK_Perfil_Suplementos_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Perfiles_Terminal] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Perfiles_Terminal] PRIMARY KEY ([Codigo])
 )
 GO
 

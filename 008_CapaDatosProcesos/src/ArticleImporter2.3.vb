@@ -346,7 +346,7 @@ Partial Public Class ArticleImporter2
                             If createWarehouse = True Then
                                 ' Crear almacen
                                 warehouseMaint.Nuevo(parsedValue)
-                                warehouseMaint.Registro.Descripcion = String.Format(Traducs.Traducs.Traduc(7728), parsedValue.ToString)
+                                warehouseMaint.Cabecera.Descripcion = String.Format(Traducs.Traducs.Traduc(7728), parsedValue.ToString)
                                 warehouseMaint.RellenaNulosCabecera()
                                 If warehouseMaint.Grabar(False, True, True, True) = True Then
                                     warehouseRow = warehouses.NewAlmacenesRow
@@ -566,7 +566,7 @@ Partial Public Class ArticleImporter2
                             If createWarehouse = True Then
                                 ' Crear almacen
                                 warehouseMaint.Nuevo(warehouseCode)
-                                warehouseMaint.Registro.Descripcion = String.Format(Traducs.Traducs.Traduc(7728), warehouseCode.ToString)
+                                warehouseMaint.Cabecera.Descripcion = String.Format(Traducs.Traducs.Traduc(7728), warehouseCode.ToString)
                                 warehouseMaint.RellenaNulosCabecera()
                                 If warehouseMaint.Grabar(False, True, True, True) = True Then
                                     warehouseRow = warehouses.NewAlmacenesRow
@@ -843,19 +843,19 @@ Partial Public Class ArticleImporter2
                                                                 lineIndex = System.Convert.ToInt32(lineRow.Linea)
                                                                 ReDim Preserve priceRecords(lineIndex)
                                                                 priceRecords(lineIndex) = New PriceUpdater2.PriceRecord
-                                                                priceRecords(lineIndex).CodArticulo = articleCode
-                                                                priceRecords(lineIndex).PVP1 = newPvp
-                                                                priceRecords(lineIndex).PVP2 = article.Article.PVP2
-                                                                priceRecords(lineIndex).PVP3 = article.Article.PVP3
-                                                                priceRecords(lineIndex).PVP4 = article.Article.PVP4
-                                                                priceRecords(lineIndex).PVP5 = article.Article.PVP5
+                                                                priceRecords(lineIndex).wC_Articulo = articleCode
+                                                                priceRecords(lineIndex).wNuevoPVP_1 = newPvp
+                                                                priceRecords(lineIndex).wNuevoPVP_2 = article.Article.PVP2
+                                                                priceRecords(lineIndex).wNuevoPVP_3 = article.Article.PVP3
+                                                                priceRecords(lineIndex).wNuevoPVP_4 = article.Article.PVP4
+                                                                priceRecords(lineIndex).wNuevoPVP_5 = article.Article.PVP5
                                                             End If
                                                         End If
                                                     End If
                                                 End If
                                             Next lineRow
                                             If updatePrices = True Then
-                                                albaran.SavePriceRecords(priceRecords, Nothing, Nothing)
+                                                albaran.ProcesarPreciosModificados(priceRecords, Nothing, Nothing)
                                             End If
                                         Case 4
                                             ' Type 4 passes the update, confirmation and unit

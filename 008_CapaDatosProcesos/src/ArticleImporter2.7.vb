@@ -843,7 +843,7 @@ Partial Public Class ArticleImporter2
                                 If CrearFamilia Then
                                     If idFamilia > 0 Then
                                         fGrabarFamilia.Nuevo(idFamilia)
-                                        fGrabarFamilia.FgfDatosGrabaBasicos.Descripcion = String.Format(Traducs.Traducs.Traduc(7659), idFamilia.ToString)
+                                        fGrabarFamilia.Cabecera.Descripcion = String.Format(Traducs.Traducs.Traduc(7659), idFamilia.ToString)
                                         fGrabarFamilia.RellenaNulosCabecera()
                                         If fGrabarFamilia.Grabar(False, True, True, True) Then
                                             fFamilias = lFamilias.NewFamiliasRow
@@ -869,7 +869,7 @@ Partial Public Class ArticleImporter2
                                 If CrearSubFamilia Then
                                     If idSubFamilia > 0 Then
                                         fGrabarSubFamilia.Nuevo(idSubFamilia)
-                                        fGrabarSubFamilia.FgsDatosGrabaBasicos.Descripcion = String.Format(Traducs.Traducs.Traduc(7662), idSubFamilia.ToString)
+                                        fGrabarSubFamilia.Cabecera.Descripcion = String.Format(Traducs.Traducs.Traduc(7662), idSubFamilia.ToString)
                                         fGrabarSubFamilia.RellenaNulosCabecera()
                                         If fGrabarSubFamilia.Grabar(False, True, True, True) Then
                                             fSubFamilias = lSubFamilias.NewSubFamiliasRow

@@ -169,7 +169,7 @@ Partial Public Class ArticleImporter2
                     If k Then
 
                         alr.Nuevo(almacen)
-                        alr.HeaderRow.Descripcion = String.Format(Traduc(14779), almacen.ToString)
+                        alr.Cabecera.Descripcion = String.Format(Traduc(14779), almacen.ToString)
                         alr.RellenaNulosCabecera()
 
                         If alr.Grabar(False, True, True, True) Then

@@ -151,14 +151,14 @@ Partial Public Class DeliveryNoteFileImporter
                             End If
                             ' This returns 0 both when the series is exhausted and when the next
                             ' code would overwrite a note, so the message names both causes.
-                            Dim newCode As Decimal = purchaseNote.GetNextNumber(series, "")
+                            Dim newCode As Decimal = purchaseNote.SiguienteNumero(series, "")
                             If newCode = 0 Then
                                 messages = messages & "NO ES POSIBLE CREAR MÁS ALBARANES DE COMPRA PUES O SE HA LLEGADO AL LÍMITE O SE SOBREESCRIBIRÍAN ALBARANES" & vbCrLf
                                 hasErrors = True
                                 Exit For
                             End If
                             purchaseNote.Nuevo(series, newCode)
-                            purchaseNote.Header.Cod_Proveedor = supplierCode
+                            purchaseNote.Cabecera.Cod_Proveedor = supplierCode
 
                             ' Only the surcharge flag is read. A supplier with no row counts as
                             ' having no surcharge. The flag goes on the header and decides Por_RE
@@ -169,14 +169,14 @@ Partial Public Class DeliveryNoteFileImporter
                             Else
                                 hasSurcharge = False
                             End If
-                            purchaseNote.Header.Tiene_RE = hasSurcharge
+                            purchaseNote.Cabecera.Tiene_RE = hasSurcharge
 
-                            purchaseNote.Header.Fecha_Albaran = noteDate
-                            purchaseNote.Header.Fecha_Entrega = noteDate
-                            purchaseNote.Header.Cod_Alba_Proveedor = supplierNoteCode
-                            purchaseNote.Header.Cod_Almacen = headerWarehouse
-                            purchaseNote.Header.Tipo_Albaran = noteType
-                            purchaseNote.Header.IVA_Exento = vatExempt
+                            purchaseNote.Cabecera.Fecha_Albaran = noteDate
+                            purchaseNote.Cabecera.Fecha_Entrega = noteDate
+                            purchaseNote.Cabecera.Cod_Alba_Proveedor = supplierNoteCode
+                            purchaseNote.Cabecera.Cod_Almacen = headerWarehouse
+                            purchaseNote.Cabecera.Tipo_Albaran = noteType
+                            purchaseNote.Cabecera.IVA_Exento = vatExempt
 
                             purchaseNote.RellenaNulosCabecera()
 
@@ -266,8 +266,8 @@ Partial Public Class DeliveryNoteFileImporter
                                 ' The key comes from the header created by Nuevo, not from the
                                 ' file's note number. The line number goes through CInt, which
                                 ' rounds a fractional value.
-                                .Serie_Albaran = purchaseNote.Header.Serie_Albaran
-                                .Codigo = purchaseNote.Header.Codigo
+                                .Serie_Albaran = purchaseNote.Cabecera.Serie_Albaran
+                                .Codigo = purchaseNote.Cabecera.Codigo
                                 .Linea = CInt(lineNumber)
                                 .Cod_Articulo = articleCode
                                 .Descripcion_Articulo = description
@@ -393,8 +393,8 @@ Partial Public Class DeliveryNoteFileImporter
                             Dim subLineRow As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_Sublineas_TyCRow = purchaseNote.Lin(3).NewRow()
                             With subLineRow
 
-                                .Serie_Albaran = purchaseNote.Header.Serie_Albaran
-                                .Codigo = purchaseNote.Header.Codigo
+                                .Serie_Albaran = purchaseNote.Cabecera.Serie_Albaran
+                                .Codigo = purchaseNote.Cabecera.Codigo
                                 .Linea = CInt(lineNumber)
                                 .Cod_Articulo = articleCode
                                 .D1 = firstId

@@ -443,7 +443,7 @@ Partial Public Class DeliveryNoteImporter
 
             ' A result of 0 means no code could be taken in the series, and the file is left
             ' unrenamed.
-            Dim codigonuevoalba As Decimal = cual.NuevoCodigo(serieAlbaran, "")
+            Dim codigonuevoalba As Decimal = cual.SiguienteNumero(serieAlbaran, "")
             If codigonuevoalba = 0 Then
                 If reporta2 Then
                     l.AppendFormat("{0}-> En '{1}': Imposible crear albarán en la serie {2} y el albarán no será procesado", Date.Now.ToString("dd/MM/yyyy hh:mm:ss"), ficheroimp, serieAlbaran).AppendLine()

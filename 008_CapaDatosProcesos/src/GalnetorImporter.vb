@@ -1099,13 +1099,13 @@ Partial Public Class GalnetorImporter
                             ' The file date serves as both the note date and the delivery date.
                             ' The supplier and warehouse come from the configured defaults.
                             oAlbAdd.Nuevo(Serie, NumAlbaran)
-                            oAlbAdd.CabRow.Cod_Proveedor = AlbaCProveedor
-                            oAlbAdd.CabRow.Fecha_Albaran = Fecha
-                            oAlbAdd.CabRow.Fecha_Entrega = Fecha
-                            oAlbAdd.CabRow.Cod_Alba_Proveedor = CodAlbaranProveedor
-                            oAlbAdd.CabRow.Cod_Almacen = AlbaCAlmacen
-                            oAlbAdd.CabRow.Tipo_Albaran = 1
-                            oAlbAdd.CabRow.IVA_Exento = False
+                            oAlbAdd.Cabecera.Cod_Proveedor = AlbaCProveedor
+                            oAlbAdd.Cabecera.Fecha_Albaran = Fecha
+                            oAlbAdd.Cabecera.Fecha_Entrega = Fecha
+                            oAlbAdd.Cabecera.Cod_Alba_Proveedor = CodAlbaranProveedor
+                            oAlbAdd.Cabecera.Cod_Almacen = AlbaCAlmacen
+                            oAlbAdd.Cabecera.Tipo_Albaran = 1
+                            oAlbAdd.Cabecera.IVA_Exento = False
 
 
                             oAlbAdd.RellenaNulosCabecera()
@@ -1285,7 +1285,7 @@ Partial Public Class GalnetorImporter
                         ' rate read from the line.
                         NewRow = oAlbAdd.Lin(1).NewRow
                         NewRow.Serie_Albaran = Serie
-                        NewRow.Codigo = oAlbAdd.CabRow.Codigo
+                        NewRow.Codigo = oAlbAdd.Cabecera.Codigo
                         LineaTáctil_Grabar += 1
                         NewRow.Linea = CInt(LineaTáctil_Grabar)
                         NewRow.Cod_Articulo = CodigoArticulo

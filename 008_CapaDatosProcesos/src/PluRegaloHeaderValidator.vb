@@ -3,6 +3,26 @@ Imports Traducs.Traducs
 
 Partial Public Class PluRegaloHeaderValidator
     Inherits CapaUtil.zMantenimiento
+
+    ' Typed view of the Jalterix settings row held (Config_Jalterix).
+    Public PromoSettings As CapaDatos.DsJalterix.Config_JalterixRow
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsJalterix.Config_JalterixDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        PromoSettings = dr
+    End Sub
+
+    ''' <summary>
+    ''' A gift PLU is a lot number followed by one serial digit: 99999912 is lot 9999991, serial 2.
+    ''' </summary>
+    Private Shared Sub SepararLoteDeNumSerie(ByVal pPlu As Decimal, ByRef pLote As Decimal, ByRef pNumSerie As Decimal)
+        pLote = Decimal.Truncate(pPlu / 10)
+        pNumSerie = pPlu - pLote * 10
+    End Sub
     ''' <summary>
     ''' Sets pMensaje only when a check fails and leaves it unchanged otherwise. Each block matches
     ''' a different column name, so at most one block runs per call. Every gift slot reads its value
@@ -15,9 +35,9 @@ Partial Public Class PluRegaloHeaderValidator
         ' The ElseIf means that when both conditions hold, only the retail-agreement message is
         ' set.
         If Columna.ColumnName = "ActivarJalterix" AndAlso PromoSettings.ActivarJalterix Then
-            If ArticuloMantenimiento.EsAcuerdoRetail() Then
+            If AppConfiguration.EsAcuerdoRetail() Then
                 pMensaje = [Traduc](14125)
-            ElseIf ArticuloMantenimiento.EsTiendaJalterix() Then
+            ElseIf AppConfiguration.EsTiendaJalterix() Then
                 pMensaje = [Traduc](14126)
             End If
         End If

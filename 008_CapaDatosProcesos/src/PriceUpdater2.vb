@@ -9,6 +9,138 @@ Partial Public Class PriceUpdater2
     Inherits zMantenimiento
     Implements IPrintableDesign
 
+    ' Typed view of the supplier delivery note held (AlbaranesC_Cabecera); its lines are Lin(1).
+    Public Cabecera As DsAlbaranesC.AlbaranesC_CabeceraRow
+
+    ''' <summary>
+    ''' Set by the stock rebuild, which posts every note again in one run.
+    ''' </summary>
+    Public ModoRecalculo As Boolean
+
+    Private mTodoActualizado As Boolean = True
+
+    ''' <summary>
+    ''' Raised when a line's cost gives no positive sale price. The handler may change pNuevosPVP,
+    ''' whose five values then become the article's prices.
+    ''' </summary>
+    Public Event eErrorCosteSinPositivo(ByVal pArticulo As Decimal, ByVal pMensaje As String, ByVal pPVPAnteriores() As Decimal, ByRef pNuevosPVP() As Decimal,
+                                        ByVal pPrecio As Decimal, ByVal pDto As Decimal, ByRef pDivisa As Boolean)
+
+    ''' <summary>
+    ''' New sale prices of one article, as saved.
+    ''' </summary>
+    Public Class PriceRecord
+        Public wC_Articulo As Decimal
+        Public wNuevoPVP_1 As Decimal
+        Public wNuevoPVP_2 As Decimal
+        Public wNuevoPVP_3 As Decimal
+        Public wNuevoPVP_4 As Decimal
+        Public wNuevoPVP_5 As Decimal
+    End Class
+
+    ''' <summary>
+    ''' Sale prices of one article before the change, with the note's cost and discount.
+    ''' </summary>
+    Public Class PriceErrorRecord
+        Public wC_Articulo As Decimal
+        Public wPVP_1 As Decimal
+        Public wPVP_2 As Decimal
+        Public wPVP_3 As Decimal
+        Public wPVP_4 As Decimal
+        Public wPVP_5 As Decimal
+        Public wPrecio_Coste_Albaran As Decimal
+        Public wDto_Albaran As Decimal
+    End Class
+
+    ''' <summary>
+    ''' pLineas links the note lines (table 1); pSublineas the serial-number and size-and-colour
+    ''' sublines (tables 2 and 3).
+    ''' </summary>
+    Public Sub New(ByVal pLineas As Boolean, ByVal pSublineas As Boolean)
+        MyBase.New(0)
+        EnlaceCabecera(New DsAlbaranesC.AlbaranesC_CabeceraDataTable)
+        If pLineas Then EnlaceLineas(1, New DsAlbaranesC.AlbaranesC_LineasDataTable)
+        If pSublineas Then
+            EnlaceLineas(2, New DsAlbaranesC.AlbaranesC_SublineasDataTable)
+            EnlaceLineas(3, New DsAlbaranesC.AlbaranesC_Sublineas_TyCDataTable)
+        End If
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Cabecera = dr
+    End Sub
+
+    ''' <summary>
+    ''' Next free note number of a series: one above the highest, or 1. pFiltro, when given, is an
+    ''' extra condition on AlbaranesC_Cabecera.
+    ''' </summary>
+    Public Function SiguienteNumero(ByVal pSerie As String, ByVal pFiltro As String) As Decimal
+        Dim ftba_albaranes As New zTableAdapter
+        Dim fConsulta As String = "SELECT MAX(Codigo) FROM AlbaranesC_Cabecera WHERE Serie_Albaran = @Serie"
+        If pFiltro <> "" Then fConsulta &= " AND (" & pFiltro & ")"
+        Dim fMaximo As Object = ftba_albaranes.EjecutarEscalarConParametros(fConsulta, New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", pSerie)})
+        If fMaximo Is Nothing OrElse IsDBNull(fMaximo) Then Return 1
+        Return CDec(fMaximo) + 1
+    End Function
+
+    ''' <summary>
+    ''' True while every note posted through this object went into stock without error.
+    ''' </summary>
+    Public ReadOnly Property TodoActualizado As Boolean
+        Get
+            Return mTodoActualizado
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Posts the lines of the note held into stock as a purchase dated on the note: only those whose
+    ''' article is in pArticulos, or all of them when it is Nothing. Returns "" or the error text.
+    ''' </summary>
+    Public Function ActualizarStock(ByVal pArticulos As HashSet(Of Decimal)) As String
+        Dim fMovimientos As New DsStock.DTStockDataTable
+        For Each fLinea As DsAlbaranesC.AlbaranesC_LineasRow In Lin(1).Select()
+            If pArticulos IsNot Nothing AndAlso Not pArticulos.Contains(fLinea.Cod_Articulo) Then Continue For
+            Dim fAlmacen As Decimal = If(fLinea.IsNull("Cod_Almacen"), Cabecera.Cod_Almacen, fLinea.Cod_Almacen)
+            fMovimientos.AddDTStockRow(Cabecera.Fecha_Albaran, fLinea.Cod_Articulo, fAlmacen, fLinea.Uds_Regaladas, 0, fLinea.Indice_Coeficiente,
+                                       fLinea.Uds * If(fLinea.Coeficiente = 0, 1, fLinea.Coeficiente), fLinea.Precio, fLinea.Dto, fLinea.Total)
+        Next
+        Dim fError As String = StockSummaryBuilder.PostStockMovements(fMovimientos, MovementKind.Compra, Cabecera.Fecha_Albaran)
+        If fError <> "" Then mTodoActualizado = False
+        Return fError
+    End Function
+
+    ''' <summary>
+    ''' Articles whose sale prices changed get their price labels marked for printing again.
+    ''' pAnteriores and pCalculados, when given, hold the prices before the change and the ones
+    ''' worked out from the cost.
+    ''' </summary>
+    Public Sub ProcesarPreciosModificados(ByVal pNuevos() As PriceRecord, ByVal pAnteriores() As PriceErrorRecord, ByVal pCalculados() As PriceRecord)
+        If pNuevos Is Nothing Then Exit Sub
+        Dim fArticulo As New ArticuloMantenimiento(False, False, False, False, False, False, False, False, False, False, False)
+        For Each fPrecio As PriceRecord In pNuevos
+            If fPrecio Is Nothing OrElse Not fArticulo.Leer(fPrecio.wC_Articulo) Then Continue For
+            fArticulo.Article.ArticuloModificado = False
+            fArticulo.Article.Es_Modificado_Etiquetas = False
+            fArticulo.Grabar(False, True, True, True)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The note's data for its print design.
+    ''' </summary>
+    Public Function GetPrintData() As ClsPruebaDeDisenyos.PruebaDisenyo.DatosImpresion Implements IPrintableDesign.GetPrintData
+        Dim fDs As New DsAlbaranesC With {.EnforceConstraints = False}
+        If HayDatos() Then
+            fDs.AlbaranesC_Cabecera.ImportRow(Cabecera)
+            If Lin(1) IsNot Nothing Then
+                For Each fLinea As DataRow In Lin(1).Select()
+                    fDs.AlbaranesC_Lineas.ImportRow(fLinea)
+                Next
+            End If
+        End If
+        Return New ClsPruebaDeDisenyos.PruebaDisenyo.DatosImpresion(fDs, fDs.AlbaranesC_Cabecera)
+    End Function
+
     ''' <summary>
     ''' Recalculates the five sale prices of each line's article from the line cost, when the
     ''' article allows it, and saves the article. If pGrabarLinea_PVP_AlbP is set, it passes records

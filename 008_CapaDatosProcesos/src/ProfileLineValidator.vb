@@ -4,6 +4,37 @@ Imports Traducs.Traducs
 
 Partial Public Class ProfileLineValidator
     Inherits zMantenimiento
+
+    ' Typed views: the profile header (Perfiles_Terminal) and the current row of each line table,
+    ' 1 department lines, 2 article lines, 3 subdepartment lines.
+    Public Perfiles_Perfiles As DsPerfilesArticulos.Perfiles_TerminalRow
+    Public Departamentos_Perfiles As DsPerfilesArticulos.Departamentos_PerfilesRow
+    Public Articulos_Perfil As DsPerfilesArticulos.Articulos_PerfilRow
+    Public DtDepartAsociados_PA As DsPerfilesArticulos.DepartamentosAsociados_PerfilesRow
+
+    ''' <summary>
+    ''' Department the article lines being entered belong to; 0 accepts an article of any
+    ''' department.
+    ''' </summary>
+    Public nDptoPerfil As Decimal
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New DsPerfilesArticulos.Perfiles_TerminalDataTable)
+        EnlaceLineas(1, New DsPerfilesArticulos.Departamentos_PerfilesDataTable)
+        EnlaceLineas(2, New DsPerfilesArticulos.Articulos_PerfilDataTable)
+        EnlaceLineas(3, New DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Perfiles_Perfiles = dr
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoLineas(ByVal nTabla As Integer, ByRef dr As DataRow)
+        If nTabla = 1 Then Departamentos_Perfiles = dr
+        If nTabla = 2 Then Articulos_Perfil = dr
+        If nTabla = 3 Then DtDepartAsociados_PA = dr
+    End Sub
     ''' <summary>
     ''' Validates one edited column of a profile line and reports a rejection by setting MsgError.
     ''' An empty MsgError means the value is accepted. NumLin selects the table: 1 is department

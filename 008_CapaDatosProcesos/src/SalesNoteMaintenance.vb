@@ -1226,7 +1226,7 @@ Partial Public Class SalesNoteMaintenance
 
                 Dim Alm As New WarehouseLookup
                 If Alm.Leer(LineaActual.Almacen) Then
-                    LineaActual.Nombre_Almacen = Alm.DatosAlmacen.Descripcion
+                    LineaActual.Nombre_Almacen = Alm.Cabecera.Descripcion
                 Else
                     gerror = Traducs.Traducs.Traduc(4560)
                 End If

@@ -447,9 +447,9 @@ Partial Public Class SalesReports
             dtStock.AcceptChanges()
 
             ' The descriptions of both subfamily bounds are passed to the report as parameters.
-            descSubFamilia = SubfamilyLookup.ajvc(subFamiliaInicial)
+            descSubFamilia = SubfamilyLookup.GetDescription(subFamiliaInicial)
             AsignarParametro("DescSubFamIni", descSubFamilia, True)
-            descSubFamilia = SubfamilyLookup.ajvc(subFamiliaFinal)
+            descSubFamilia = SubfamilyLookup.GetDescription(subFamiliaFinal)
             AsignarParametro("DescSubFamFin", descSubFamilia, True)
             EnlazarListado(dtStock)
         End Sub

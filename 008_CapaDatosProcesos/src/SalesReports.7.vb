@@ -79,7 +79,7 @@ Partial Class SalesReports
          For Each drUnidMovEntrada In dtUnidadesMov.Select
 
             ndxTerminal = TerminalMaintenanceValidator.akdy(drUnidMovEntrada("Terminal"))
-            lsFamilia = FamilyLookup.aiim(drUnidMovEntrada("CodFamilia"))
+            lsFamilia = FamilyLookup.GetDescription(drUnidMovEntrada("CodFamilia"))
             ' The group number rises only when the family differs from the previous row's. Rows of
             ' one family share a number only while they are consecutive in the PLU order.
             If CDec(drUnidMovEntrada("CodFamilia")) <> ndxCodFamil Then ndxTipoMov += 1
@@ -102,7 +102,7 @@ Partial Class SalesReports
 
          For Each drUnidMovEntrada In dtUnidadesMov.Select
             ndxTerminal = TerminalMaintenanceValidator.akdy(drUnidMovEntrada("Terminal"))
-            lsFamilia = FamilyLookup.aiim(drUnidMovEntrada("CodFamilia"))
+            lsFamilia = FamilyLookup.GetDescription(drUnidMovEntrada("CodFamilia"))
             lbDepart = False
             ' A family already in Dita reuses that row's Tipo, so combined-item rows group with
             ' the same family's plain rows instead of opening a new group.
@@ -129,7 +129,7 @@ Partial Class SalesReports
          tDocuLin.FillMasivo(dtUnidadesMov, sqlCampos, sqlTablas, sqlCondi, "CodFamilia", False, True, sqlOrden)
          For Each drUnidMovEntrada In dtUnidadesMov.Select
             ndxTerminal = TerminalMaintenanceValidator.akdy(drUnidMovEntrada("Terminal"))
-            lsFamilia = FamilyLookup.aiim(drUnidMovEntrada("CodFamilia"))
+            lsFamilia = FamilyLookup.GetDescription(drUnidMovEntrada("CodFamilia"))
             lbDepart = False
             For Each drMovdescuento In Dita.Select("Familia = " & CDec(drUnidMovEntrada("CodFamilia")))
                s1 = drMovdescuento.Tipo

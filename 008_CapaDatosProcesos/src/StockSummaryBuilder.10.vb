@@ -90,7 +90,7 @@ Partial Public Class StockSummaryBuilder
             Else
                 fila.StockDiferencia = fila.StockMinMax - fila.StockActual
             End If
-            fila.NomAlmacen = WarehouseLookup.ahty(fila.CodAlmacen)
+            fila.NomAlmacen = WarehouseLookup.GetDescription(fila.CodAlmacen)
         Next
 
 
@@ -164,7 +164,7 @@ Partial Public Class StockSummaryBuilder
             SA = FilaMinMax.SA
             CodProveedor = FilaMinMax.Proveedor_Por_Defecto
             strReferencia = FilaMinMax.Expr3
-            NomAlmacen = WarehouseLookup.ahty(CodAlmacen)
+            NomAlmacen = WarehouseLookup.GetDescription(CodAlmacen)
 
             ' Null columns become empty strings so the row is always added with text.
             If FilaMinMax.IsDescripcionNull Then
@@ -187,7 +187,7 @@ Partial Public Class StockSummaryBuilder
 
             If TipoFamiliaDpto = 1 Then
                 CodFam = FilaMinMax.CodFamilia
-                strFamDepto = FamilyLookup.aiim(CodFam)
+                strFamDepto = FamilyLookup.GetDescription(CodFam)
             Else
                 CodFam = FilaMinMax.Cod_Depto_Venta
                 strFamDepto = DepartmentLookup.aied(CodFam, True)

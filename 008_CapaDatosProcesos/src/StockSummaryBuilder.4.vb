@@ -129,14 +129,14 @@ Partial Public Class StockSummaryBuilder
 			' just the notes whose flag is 'False'.
 			Adaptador.Fill(b_AlbaranesC_Cabecera, "*", "AlbaranesC_Cabecera", "PrecioCosteActualizar = 'False'", "Serie_Albaran,Codigo", False, True, "")
 		End If
-		AlbaranesCPost.xxe = True
+		AlbaranesCPost.ModoRecalculo = True
 		For Each RLinPost As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow In b_AlbaranesC_Cabecera.Select
 			With RLinPost
 				ClaveAlbaran = .Serie_Albaran
 				NumAlbaran = .Codigo
 				_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8737), ClaveAlbaran, NumAlbaran))
 				If AlbaranesCPost.Leer(ClaveAlbaran, NumAlbaran) Then
-					MensError = AlbaranesCPost.xzn(True)
+					MensError = AlbaranesCPost.ActualizarStock(Nothing)
 					' An error from one note is shown and the loop goes on with the next, so one
 					' run can raise several messages.
 					If MensError <> "" Then
@@ -145,7 +145,7 @@ Partial Public Class StockSummaryBuilder
 				End If
 			End With
 		Next
-		If Not AlbaranesCPost.xzz Then
+		If Not AlbaranesCPost.TodoActualizado Then
 			zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(8738), MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 		End If
 
@@ -471,20 +471,20 @@ Partial Public Class StockSummaryBuilder
 		'----------------------------------------------------------------
 		'IMPORTANTE: Hay que hacer primero los albaranes a clientes y luego los albaranes de proveedor para que se procesen siempre los de proveedor (que son los que ajustan el coste de las compras) de forma posterior. De esta forma podemos asegurar que cualquier cambio de coste al final siempre se tiene en cuenta. Esto es MUY importante porque a veces un cliente nos han pedido que el albaran del proveedor refleje exactamente el coste con el que ha llegado la mercancia y ese coste siempre se debe respetar durante todos los calculos y procesos, por eso al grabar un albaran de proveedor se pone automaticamente el flag PrecioCosteActualizar para que nunca se modifique durante todo el proceso de actualizacion de stocks.
 		Adaptador.Fill(AlbaranesCTmp, "*", "AlbaranesC_Cabecera", "", "Serie_Albaran,Codigo", False, True, "")
-		AlbaranesCPost.xxe = True
+		AlbaranesCPost.ModoRecalculo = True
 		For Each RLinPost As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow In AlbaranesCTmp.Select
 			With RLinPost
 				ClaveAlbaran = .Serie_Albaran
 				NumAlbaran = .Codigo
 				If AlbaranesCPost.Leer(ClaveAlbaran, NumAlbaran) Then
-					MensError = AlbaranesCPost.xzo(ArticulosAfectados)
+					MensError = AlbaranesCPost.ActualizarStock(ArticulosAfectados)
 					If MensError <> "" Then
 						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 					End If
 				End If
 			End With
 		Next
-		If Not AlbaranesCPost.xzz Then
+		If Not AlbaranesCPost.TodoActualizado Then
 			zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(8738), MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 		End If
 

@@ -167,7 +167,7 @@ Partial Public Class VatChangeProcessor
     ''' Raises each of the article's prices (price lists 1 to 5, proportions 2 to 9) by
     ''' PorcentajeCambio percent, but only where the matching P&lt;n&gt;P&lt;m&gt; flag is set on
     ''' the change header. The row is changed in memory only and nothing is saved here. Example:
-    ''' 10.00 with PorcentajeCambio 21 gives 10.00 + 2.10 = 12.10 before aggk and FPrecio. A
+    ''' 10.00 with PorcentajeCambio 21 gives 10.00 + 2.10 = 12.10 before RedondearPrecio and FPrecio. A
     ''' negative percentage lowers the price, so -10 on 50.00 gives 45.00.
     ''' </summary>
     Private Function agfv(ByRef pFila As DsArticulos.ArticulosRow, ByVal pCambioCabecera As DsCambioIVA.CambiosIVA_CabeceraRow,
@@ -182,169 +182,169 @@ Partial Public Class VatChangeProcessor
             ' The increase is computed on the price as stored now, so running this twice on the
             ' same row compounds. Two 10% rises on 100.00 give 110.00 and then 121.00, not 120.00.
             decPrecio = pFila.PVP1_Proporcion_2 + (pFila.PVP1_Proporcion_2 * (PorcentajeCambio / 100))
-            ' The raw value goes through aggk with the rounding amount and switch, then through
+            ' The raw value goes through RedondearPrecio with the rounding amount and switch, then through
             ' FPrecio, before it is stored. Every updated price passes both steps.
-            pFila.PVP1_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P3 Then
             decPrecio = pFila.PVP1_Proporcion_3 + (pFila.PVP1_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P4 Then
             decPrecio = pFila.PVP1_Proporcion_4 + (pFila.PVP1_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P5 Then
             decPrecio = pFila.PVP1_Proporcion_5 + (pFila.PVP1_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P6 Then
             decPrecio = pFila.PVP1_Proporcion_6 + (pFila.PVP1_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P7 Then
             decPrecio = pFila.PVP1_Proporcion_7 + (pFila.PVP1_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P8 Then
             decPrecio = pFila.PVP1_Proporcion_8 + (pFila.PVP1_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P9 Then
             decPrecio = pFila.PVP1_Proporcion_9 + (pFila.PVP1_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
 
         If pCambioCabecera.P2P2 Then
             decPrecio = pFila.PVP2_Proporcion_2 + (pFila.PVP2_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P3 Then
             decPrecio = pFila.PVP2_Proporcion_3 + (pFila.PVP2_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P4 Then
             decPrecio = pFila.PVP2_Proporcion_4 + (pFila.PVP2_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P5 Then
             decPrecio = pFila.PVP2_Proporcion_5 + (pFila.PVP2_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P6 Then
             decPrecio = pFila.PVP2_Proporcion_6 + (pFila.PVP2_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P7 Then
             decPrecio = pFila.PVP2_Proporcion_7 + (pFila.PVP2_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P8 Then
             decPrecio = pFila.PVP2_Proporcion_8 + (pFila.PVP2_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P9 Then
             decPrecio = pFila.PVP2_Proporcion_9 + (pFila.PVP2_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
 
         If pCambioCabecera.P3P2 Then
             decPrecio = pFila.PVP3_Proporcion_2 + (pFila.PVP3_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P3 Then
             decPrecio = pFila.PVP3_Proporcion_3 + (pFila.PVP3_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P4 Then
             decPrecio = pFila.PVP3_Proporcion_4 + (pFila.PVP3_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P5 Then
             decPrecio = pFila.PVP3_Proporcion_5 + (pFila.PVP3_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P6 Then
             decPrecio = pFila.PVP3_Proporcion_6 + (pFila.PVP3_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P7 Then
             decPrecio = pFila.PVP3_Proporcion_7 + (pFila.PVP3_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P8 Then
             decPrecio = pFila.PVP3_Proporcion_8 + (pFila.PVP3_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P9 Then
             decPrecio = pFila.PVP3_Proporcion_9 + (pFila.PVP3_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
 
         If pCambioCabecera.P4P2 Then
             decPrecio = pFila.PVP4_Proporcion_2 + (pFila.PVP4_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P3 Then
             decPrecio = pFila.PVP4_Proporcion_3 + (pFila.PVP4_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P4 Then
             decPrecio = pFila.PVP4_Proporcion_4 + (pFila.PVP4_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P5 Then
             decPrecio = pFila.PVP4_Proporcion_5 + (pFila.PVP4_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P6 Then
             decPrecio = pFila.PVP4_Proporcion_6 + (pFila.PVP4_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P7 Then
             decPrecio = pFila.PVP4_Proporcion_7 + (pFila.PVP4_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P8 Then
             decPrecio = pFila.PVP4_Proporcion_8 + (pFila.PVP4_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P9 Then
             decPrecio = pFila.PVP4_Proporcion_9 + (pFila.PVP4_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
 
         If pCambioCabecera.P5P2 Then
             decPrecio = pFila.PVP5_Proporcion_2 + (pFila.PVP5_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P3 Then
             decPrecio = pFila.PVP5_Proporcion_3 + (pFila.PVP5_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P4 Then
             decPrecio = pFila.PVP5_Proporcion_4 + (pFila.PVP5_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P5 Then
             decPrecio = pFila.PVP5_Proporcion_5 + (pFila.PVP5_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P6 Then
             decPrecio = pFila.PVP5_Proporcion_6 + (pFila.PVP5_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P7 Then
             decPrecio = pFila.PVP5_Proporcion_7 + (pFila.PVP5_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P8 Then
             decPrecio = pFila.PVP5_Proporcion_8 + (pFila.PVP5_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P9 Then
             decPrecio = pFila.PVP5_Proporcion_9 + (pFila.PVP5_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
     End Function
 
@@ -360,169 +360,179 @@ Partial Public Class VatChangeProcessor
 
         If pCambioCabecera.P1P2Perf Then
             decPrecio = pFila.PVP1_Proporcion_2 + (pFila.PVP1_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P3Perf Then
             decPrecio = pFila.PVP1_Proporcion_3 + (pFila.PVP1_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P4Perf Then
             decPrecio = pFila.PVP1_Proporcion_4 + (pFila.PVP1_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P5Perf Then
             decPrecio = pFila.PVP1_Proporcion_5 + (pFila.PVP1_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P6Perf Then
             decPrecio = pFila.PVP1_Proporcion_6 + (pFila.PVP1_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P7Perf Then
             decPrecio = pFila.PVP1_Proporcion_7 + (pFila.PVP1_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P8Perf Then
             decPrecio = pFila.PVP1_Proporcion_8 + (pFila.PVP1_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P1P9Perf Then
             decPrecio = pFila.PVP1_Proporcion_9 + (pFila.PVP1_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP1_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP1_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
 
         If pCambioCabecera.P2P2Perf Then
             decPrecio = pFila.PVP2_Proporcion_2 + (pFila.PVP2_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P3Perf Then
             decPrecio = pFila.PVP2_Proporcion_3 + (pFila.PVP2_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P4Perf Then
             decPrecio = pFila.PVP2_Proporcion_4 + (pFila.PVP2_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P5Perf Then
             decPrecio = pFila.PVP2_Proporcion_5 + (pFila.PVP2_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P6Perf Then
             decPrecio = pFila.PVP2_Proporcion_6 + (pFila.PVP2_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P7Perf Then
             decPrecio = pFila.PVP2_Proporcion_7 + (pFila.PVP2_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P8Perf Then
             decPrecio = pFila.PVP2_Proporcion_8 + (pFila.PVP2_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P2P9Perf Then
             decPrecio = pFila.PVP2_Proporcion_9 + (pFila.PVP2_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP2_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP2_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
 
         If pCambioCabecera.P3P2Perf Then
             decPrecio = pFila.PVP3_Proporcion_2 + (pFila.PVP3_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P3Perf Then
             decPrecio = pFila.PVP3_Proporcion_3 + (pFila.PVP3_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P4Perf Then
             decPrecio = pFila.PVP3_Proporcion_4 + (pFila.PVP3_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P5Perf Then
             decPrecio = pFila.PVP3_Proporcion_5 + (pFila.PVP3_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P6Perf Then
             decPrecio = pFila.PVP3_Proporcion_6 + (pFila.PVP3_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P7Perf Then
             decPrecio = pFila.PVP3_Proporcion_7 + (pFila.PVP3_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P8Perf Then
             decPrecio = pFila.PVP3_Proporcion_8 + (pFila.PVP3_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P3P9Perf Then
             decPrecio = pFila.PVP3_Proporcion_9 + (pFila.PVP3_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP3_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP3_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
 
         If pCambioCabecera.P4P2Perf Then
             decPrecio = pFila.PVP4_Proporcion_2 + (pFila.PVP4_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P3Perf Then
             decPrecio = pFila.PVP4_Proporcion_3 + (pFila.PVP4_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P4Perf Then
             decPrecio = pFila.PVP4_Proporcion_4 + (pFila.PVP4_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P5Perf Then
             decPrecio = pFila.PVP4_Proporcion_5 + (pFila.PVP4_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P6Perf Then
             decPrecio = pFila.PVP4_Proporcion_6 + (pFila.PVP4_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P7Perf Then
             decPrecio = pFila.PVP4_Proporcion_7 + (pFila.PVP4_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P8Perf Then
             decPrecio = pFila.PVP4_Proporcion_8 + (pFila.PVP4_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P4P9Perf Then
             decPrecio = pFila.PVP4_Proporcion_9 + (pFila.PVP4_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP4_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP4_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
 
         If pCambioCabecera.P5P2Perf Then
             decPrecio = pFila.PVP5_Proporcion_2 + (pFila.PVP5_Proporcion_2 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_2 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_2 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P3Perf Then
             decPrecio = pFila.PVP5_Proporcion_3 + (pFila.PVP5_Proporcion_3 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_3 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_3 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P4Perf Then
             decPrecio = pFila.PVP5_Proporcion_4 + (pFila.PVP5_Proporcion_4 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_4 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_4 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P5Perf Then
             decPrecio = pFila.PVP5_Proporcion_5 + (pFila.PVP5_Proporcion_5 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_5 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_5 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P6Perf Then
             decPrecio = pFila.PVP5_Proporcion_6 + (pFila.PVP5_Proporcion_6 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_6 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_6 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P7Perf Then
             decPrecio = pFila.PVP5_Proporcion_7 + (pFila.PVP5_Proporcion_7 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_7 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_7 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P8Perf Then
             decPrecio = pFila.PVP5_Proporcion_8 + (pFila.PVP5_Proporcion_8 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_8 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_8 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
         If pCambioCabecera.P5P9Perf Then
             decPrecio = pFila.PVP5_Proporcion_9 + (pFila.PVP5_Proporcion_9 * (PorcentajeCambio / 100))
-            pFila.PVP5_Proporcion_9 = CapaUtil.zDecimales.FPrecio(aggk(decPrecio, pdecRedondeo, pbytRedondeo))
+            pFila.PVP5_Proporcion_9 = CapaUtil.zDecimales.FPrecio(RedondearPrecio(decPrecio, pdecRedondeo, pbytRedondeo))
         End If
     End Function
 #End Region
+
+    ''' <summary>
+    ''' Rounds a price to a multiple of pMultiplo, up with pPorExceso and down without it. A multiple
+    ''' of 0 leaves the price as it is.
+    ''' </summary>
+    Private Shared Function RedondearPrecio(ByVal pPrecio As Decimal, ByVal pMultiplo As Decimal, ByVal pPorExceso As Boolean) As Decimal
+        If pMultiplo = 0 Then Return pPrecio
+        If pPorExceso Then Return CapaUtil.zRutinas.Redondeo(pPrecio, pMultiplo)
+        Return Decimal.Floor(pPrecio / pMultiplo) * pMultiplo
+    End Function
 
 End Class

@@ -814,7 +814,7 @@ Partial Public Class ImportRunner
 
                                 ' A result of 0 means no number could be taken for this series,
                                 ' and the file is then dropped.
-                                Dim vAlbaranNuevoID As Decimal = objNumAlbC.CogerNumero(pSerie, "")
+                                Dim vAlbaranNuevoID As Decimal = objNumAlbC.SiguienteNumero(pSerie, "")
                                 If vAlbaranNuevoID = 0 Then
                                     If vRapport Then
                                         vErrores &= String.Format("IMPOSIBLE CREAR EL ALBARÁN DE COMPRA {0}: NO ES POSIBLE PUES O SE HA LLEGADO AL LÍMITE O SE SOBREESCRIBIRÍAN ALBARANES >>> {1}", vItem, vCvsBufer) & vbCrLf

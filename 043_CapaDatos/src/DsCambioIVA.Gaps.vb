@@ -9,6 +9,10 @@ Partial Public Class DsCambioIVA
 
     Private tableCambiosIVA_Cabecera As CambiosIVA_CabeceraDataTable
 
+    Private tableCambiosIVA_Lineas As CambiosIVA_LineasDataTable
+
+    Private relationFK_CambiosIVA_Lineas_CambiosIVA_Cabecera As Global.System.Data.DataRelation
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -25,6 +29,13 @@ Partial Public Class DsCambioIVA
     Public ReadOnly Property CambiosIVA_Cabecera() As CambiosIVA_CabeceraDataTable
         Get
             Return Me.tableCambiosIVA_Cabecera
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property CambiosIVA_Lineas() As CambiosIVA_LineasDataTable
+        Get
+            Return Me.tableCambiosIVA_Lineas
         End Get
     End Property
 
@@ -73,6 +84,13 @@ Partial Public Class DsCambioIVA
                 Me.tableCambiosIVA_Cabecera.InitVars
             End If
         End If
+        Me.tableCambiosIVA_Lineas = CType(MyBase.Tables("CambiosIVA_Lineas"),CambiosIVA_LineasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCambiosIVA_Lineas) Is Nothing) Then
+                Me.tableCambiosIVA_Lineas.InitVars
+            End If
+        End If
+        Me.relationFK_CambiosIVA_Lineas_CambiosIVA_Cabecera = Me.Relations("FK_CambiosIVA_Lineas_CambiosIVA_Cabecera")
     End Sub
 
     Private Sub InitClass()
@@ -83,6 +101,10 @@ Partial Public Class DsCambioIVA
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableCambiosIVA_Cabecera = New CambiosIVA_CabeceraDataTable()
         MyBase.Tables.Add(Me.tableCambiosIVA_Cabecera)
+        Me.tableCambiosIVA_Lineas = New CambiosIVA_LineasDataTable()
+        MyBase.Tables.Add(Me.tableCambiosIVA_Lineas)
+        Me.relationFK_CambiosIVA_Lineas_CambiosIVA_Cabecera = New Global.System.Data.DataRelation("FK_CambiosIVA_Lineas_CambiosIVA_Cabecera", New Global.System.Data.DataColumn() {Me.tableCambiosIVA_Cabecera.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableCambiosIVA_Lineas.CodigoColumn}, false)
+        Me.Relations.Add(Me.relationFK_CambiosIVA_Lineas_CambiosIVA_Cabecera)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -3013,4 +3035,492 @@ Partial Public Class DsCambioIVA
             End Get
         End Property
     End Class
+    Public Delegate Sub CambiosIVA_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As CambiosIVA_LineasRowChangeEvent)
+
+    Partial Public Class CambiosIVA_LineasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of CambiosIVA_LineasRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnNlinea As Global.System.Data.DataColumn
+
+        Private columnCodigo_Iva As Global.System.Data.DataColumn
+
+        Private columnIva As Global.System.Data.DataColumn
+
+        Private columnRecargo As Global.System.Data.DataColumn
+
+        Private columnCodigo_IvaNuevo As Global.System.Data.DataColumn
+
+        Private columnIvaNuevo As Global.System.Data.DataColumn
+
+        Private columnRecargoNuevo As Global.System.Data.DataColumn
+
+        Private columnAumento As Global.System.Data.DataColumn
+
+        Private columnRedondear As Global.System.Data.DataColumn
+
+        Private columnPorExceso As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "CambiosIVA_Lineas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property NlineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNlinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_IvaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Iva
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIva
+            End Get
+        End Property
+
+        Public ReadOnly Property RecargoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRecargo
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_IvaNuevoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_IvaNuevo
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaNuevoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaNuevo
+            End Get
+        End Property
+
+        Public ReadOnly Property RecargoNuevoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRecargoNuevo
+            End Get
+        End Property
+
+        Public ReadOnly Property AumentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAumento
+            End Get
+        End Property
+
+        Public ReadOnly Property RedondearColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRedondear
+            End Get
+        End Property
+
+        Public ReadOnly Property PorExcesoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPorExceso
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As CambiosIVA_LineasRow
+            Get
+                Return CType(Me.Rows(index),CambiosIVA_LineasRow)
+            End Get
+        End Property
+
+        Public Event CambiosIVA_LineasRowChanging As CambiosIVA_LineasRowChangeEventHandler
+
+        Public Event CambiosIVA_LineasRowChanged As CambiosIVA_LineasRowChangeEventHandler
+
+        Public Event CambiosIVA_LineasRowDeleting As CambiosIVA_LineasRowChangeEventHandler
+
+        Public Event CambiosIVA_LineasRowDeleted As CambiosIVA_LineasRowChangeEventHandler
+
+        Public Overloads Sub AddCambiosIVA_LineasRow(ByVal row As CambiosIVA_LineasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Function FindByCodigoNlinea(ByVal Codigo As Decimal, ByVal Nlinea As Decimal) As CambiosIVA_LineasRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Nlinea}),CambiosIVA_LineasRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As CambiosIVA_LineasDataTable = CType(MyBase.Clone,CambiosIVA_LineasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New CambiosIVA_LineasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnNlinea = MyBase.Columns("Nlinea")
+            Me.columnCodigo_Iva = MyBase.Columns("Codigo_Iva")
+            Me.columnIva = MyBase.Columns("Iva")
+            Me.columnRecargo = MyBase.Columns("Recargo")
+            Me.columnCodigo_IvaNuevo = MyBase.Columns("Codigo_IvaNuevo")
+            Me.columnIvaNuevo = MyBase.Columns("IvaNuevo")
+            Me.columnRecargoNuevo = MyBase.Columns("RecargoNuevo")
+            Me.columnAumento = MyBase.Columns("Aumento")
+            Me.columnRedondear = MyBase.Columns("Redondear")
+            Me.columnPorExceso = MyBase.Columns("PorExceso")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnNlinea = New Global.System.Data.DataColumn("Nlinea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNlinea)
+            Me.columnCodigo_Iva = New Global.System.Data.DataColumn("Codigo_Iva", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Iva)
+            Me.columnIva = New Global.System.Data.DataColumn("Iva", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIva)
+            Me.columnRecargo = New Global.System.Data.DataColumn("Recargo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRecargo)
+            Me.columnCodigo_IvaNuevo = New Global.System.Data.DataColumn("Codigo_IvaNuevo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_IvaNuevo)
+            Me.columnIvaNuevo = New Global.System.Data.DataColumn("IvaNuevo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaNuevo)
+            Me.columnRecargoNuevo = New Global.System.Data.DataColumn("RecargoNuevo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRecargoNuevo)
+            Me.columnAumento = New Global.System.Data.DataColumn("Aumento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAumento)
+            Me.columnRedondear = New Global.System.Data.DataColumn("Redondear", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRedondear)
+            Me.columnPorExceso = New Global.System.Data.DataColumn("PorExceso", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPorExceso)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnNlinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnNlinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewCambiosIVA_LineasRow() As CambiosIVA_LineasRow
+            Return CType(Me.NewRow,CambiosIVA_LineasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New CambiosIVA_LineasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(CambiosIVA_LineasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent CambiosIVA_LineasRowChanged(Me, New CambiosIVA_LineasRowChangeEvent(CType(e.Row,CambiosIVA_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent CambiosIVA_LineasRowChanging(Me, New CambiosIVA_LineasRowChangeEvent(CType(e.Row,CambiosIVA_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent CambiosIVA_LineasRowDeleted(Me, New CambiosIVA_LineasRowChangeEvent(CType(e.Row,CambiosIVA_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent CambiosIVA_LineasRowDeleting(Me, New CambiosIVA_LineasRowChangeEvent(CType(e.Row,CambiosIVA_LineasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveCambiosIVA_LineasRow(ByVal row As CambiosIVA_LineasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class CambiosIVA_LineasRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableCambiosIVA_Lineas As CambiosIVA_LineasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableCambiosIVA_Lineas = CType(Me.Table,CambiosIVA_LineasDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Nlinea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.NlineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Nlinea' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.NlineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo_Iva() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.Codigo_IvaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Iva' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.Codigo_IvaColumn) = value
+            End Set
+        End Property
+
+        Public Property Iva() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.IvaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Iva' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.IvaColumn) = value
+            End Set
+        End Property
+
+        Public Property Recargo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.RecargoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Recargo' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.RecargoColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo_IvaNuevo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.Codigo_IvaNuevoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_IvaNuevo' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.Codigo_IvaNuevoColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaNuevo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.IvaNuevoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaNuevo' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.IvaNuevoColumn) = value
+            End Set
+        End Property
+
+        Public Property RecargoNuevo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.RecargoNuevoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RecargoNuevo' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.RecargoNuevoColumn) = value
+            End Set
+        End Property
+
+        Public Property Aumento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.AumentoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Aumento' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.AumentoColumn) = value
+            End Set
+        End Property
+
+        Public Property Redondear() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.RedondearColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Redondear' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.RedondearColumn) = value
+            End Set
+        End Property
+
+        Public Property PorExceso() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableCambiosIVA_Lineas.PorExcesoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PorExceso' in table 'CambiosIVA_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCambiosIVA_Lineas.PorExcesoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsCodigo_IvaNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.Codigo_IvaColumn)
+        End Function
+
+        Public Sub SetCodigo_IvaNull()
+            Me(Me.tableCambiosIVA_Lineas.Codigo_IvaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsIvaNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.IvaColumn)
+        End Function
+
+        Public Sub SetIvaNull()
+            Me(Me.tableCambiosIVA_Lineas.IvaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRecargoNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.RecargoColumn)
+        End Function
+
+        Public Sub SetRecargoNull()
+            Me(Me.tableCambiosIVA_Lineas.RecargoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsCodigo_IvaNuevoNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.Codigo_IvaNuevoColumn)
+        End Function
+
+        Public Sub SetCodigo_IvaNuevoNull()
+            Me(Me.tableCambiosIVA_Lineas.Codigo_IvaNuevoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsIvaNuevoNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.IvaNuevoColumn)
+        End Function
+
+        Public Sub SetIvaNuevoNull()
+            Me(Me.tableCambiosIVA_Lineas.IvaNuevoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRecargoNuevoNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.RecargoNuevoColumn)
+        End Function
+
+        Public Sub SetRecargoNuevoNull()
+            Me(Me.tableCambiosIVA_Lineas.RecargoNuevoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsAumentoNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.AumentoColumn)
+        End Function
+
+        Public Sub SetAumentoNull()
+            Me(Me.tableCambiosIVA_Lineas.AumentoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsRedondearNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.RedondearColumn)
+        End Function
+
+        Public Sub SetRedondearNull()
+            Me(Me.tableCambiosIVA_Lineas.RedondearColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPorExcesoNull() As Boolean
+            Return Me.IsNull(Me.tableCambiosIVA_Lineas.PorExcesoColumn)
+        End Function
+
+        Public Sub SetPorExcesoNull()
+            Me(Me.tableCambiosIVA_Lineas.PorExcesoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+    End Class
+
+    Public Class CambiosIVA_LineasRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As CambiosIVA_LineasRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As CambiosIVA_LineasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As CambiosIVA_LineasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class

@@ -134,6 +134,9 @@ Partial Public Class DsPerfilesArticulos
         MyBase.Tables.Add(Me.tablePerfiles_Terminal)
         Me.tableDepartamentosAsociados_Perfiles = New DepartamentosAsociados_PerfilesDataTable()
         MyBase.Tables.Add(Me.tableDepartamentosAsociados_Perfiles)
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_Departamentos_Perfiles_Perfiles_Terminal", New Global.System.Data.DataColumn() {Me.tablePerfiles_Terminal.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableDepartamentos_Perfiles.PerfilColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_Articulos_Perfil_Perfiles_Terminal", New Global.System.Data.DataColumn() {Me.tablePerfiles_Terminal.CodigoColumn}, New Global.System.Data.DataColumn() {Me.tableArticulos_Perfil.PerfilColumn}, false))
+        Me.Relations.Add(New Global.System.Data.DataRelation("FK_DepartamentosAsociados_Perfiles_Departamentos_Perfiles", New Global.System.Data.DataColumn() {Me.tableDepartamentos_Perfiles.PerfilColumn, Me.tableDepartamentos_Perfiles.LineaColumn}, New Global.System.Data.DataColumn() {Me.tableDepartamentosAsociados_Perfiles.PerfilColumn, Me.tableDepartamentosAsociados_Perfiles.LineaDeparColumn}, false))
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -4408,6 +4411,10 @@ Partial Public Class DsPerfilesArticulos
     Partial Public Class Perfiles_TerminalDataTable
         Inherits Global.System.Data.TypedTableBase(Of Perfiles_TerminalRow)
 
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "Perfiles_Terminal"
@@ -4431,6 +4438,18 @@ Partial Public Class DsPerfilesArticulos
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -4468,9 +4487,17 @@ Partial Public Class DsPerfilesArticulos
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
         End Sub
 
         Public Function NewPerfiles_TerminalRow() As Perfiles_TerminalRow
@@ -4519,6 +4546,32 @@ Partial Public Class DsPerfilesArticulos
             MyBase.New(rb)
             Me.tablePerfiles_Terminal = CType(Me.Table,Perfiles_TerminalDataTable)
         End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfiles_Terminal.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Perfiles_Terminal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfiles_Terminal.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tablePerfiles_Terminal.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Perfiles_Terminal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tablePerfiles_Terminal.DescripcionColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class Perfiles_TerminalRowChangeEvent
