@@ -325,7 +325,7 @@ Partial Public Class ArticleImporter2
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             Else
-                                IVAC = RoundBdp(IVAC, 2, MidpointRounding.AwayFromZero)
+                                IVAC = zDecimales.RoundRenverel(IVAC, 2, MidpointRounding.AwayFromZero)
                             End If
                             ' S/N flags are compared exactly and case-sensitively, so a lowercase
                             ' s or n is refused.
@@ -403,7 +403,7 @@ Partial Public Class ArticleImporter2
                                 ErrorEnCabeceraxx = True
                                 Continue For
                             Else
-                                IVAV = RoundBdp(IVAV, 2, MidpointRounding.AwayFromZero)
+                                IVAV = zDecimales.RoundRenverel(IVAV, 2, MidpointRounding.AwayFromZero)
                             End If
                             If Datos(15) <> "S" And Datos(15) <> "N" Then
                                 If qUIER Then

@@ -6,6 +6,32 @@ Imports CapaDatos
 Imports CapaUtil
 
 Partial Public Class ArticleImporter2
+
+    ''' <summary>
+    ''' Field separator of an import file as configured: "TAB" (any case) or "\t" stand for the tab
+    ''' character, any other text is used as it is.
+    ''' </summary>
+    Public Shared Function ResolveSeparator(ByVal pSeparador As String) As String
+        If pSeparador Is Nothing Then Return ""
+        If pSeparador.Trim().ToUpperInvariant() = "TAB" OrElse pSeparador = "\t" Then Return vbTab
+        Return pSeparador
+    End Function
+
+    ''' <summary>
+    ''' True for a date written as eight digits year, month, day (yyyyMMdd), e.g. "20240131".
+    ''' </summary>
+    Public Shared Function EsFechaValida(ByVal pTexto As String) As Boolean
+        Dim fFecha As Date
+        Return pTexto IsNot Nothing AndAlso Date.TryParseExact(pTexto.Trim(), "yyyyMMdd", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, fFecha)
+    End Function
+
+    ''' <summary>
+    ''' The date of an eight-digit yyyyMMdd text that EsFechaValida accepts.
+    ''' </summary>
+    Public Shared Function ConvertirFecha(ByVal pTexto As String) As Date
+        Return Date.ParseExact(pTexto.Trim(), "yyyyMMdd", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
     ''' <summary>
     ''' Imports every line of the articles file named in importRow. TipoArticulos = 1 selects the
     ''' short layout of at least 7 fields; any other value selects the full layout of at least 37

@@ -76,7 +76,7 @@ Partial Public Class ArticleListBuilder
     Dim lStock As New CapaDatos.DsArticulos.Articulos_StockDataTable
     ' One query loads stock for all listed codes in the chosen warehouse. The check above keeps
     ' the comma-joined IN list from being empty.
-    If Not Me.mSessionContext.uzn(lStock, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_Stock), String.Format("{0} IN ({1}) AND {2} = @CodigoAlmacen", lStock.CodigoColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode)), lStock.Codigo_AlmacenColumn.ColumnName), New List(Of SqlParameter) From {New SqlParameter("@CodigoAlmacen", pCodigoAlmacen)}, "", False, True, "") Then
+    If Not Me.mSessionContext.uzn(lStock, "*", Me.mPriceRules.NombreTabla(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_Stock), String.Format("{0} IN ({1}) AND {2} = @CodigoAlmacen", lStock.CodigoColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode)), lStock.Codigo_AlmacenColumn.ColumnName), New List(Of SqlParameter) From {New SqlParameter("@CodigoAlmacen", pCodigoAlmacen)}, "", False, True, "") Then
       Return New ArticleListSet(ArticleListSet.ArticleKind.StockError)
     End If
 
@@ -88,17 +88,17 @@ Partial Public Class ArticleListBuilder
     ' Size, colour and sale data are read only when asked. Otherwise these four tables stay empty
     ' and the sale level stays zero.
     If pCargarTallasYColores Then
-      If Not Me.mSessionContext.uzn(lTyC, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_TyC), String.Format("{0} IN ({1})", lTyC.ArticuloColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode))), New List(Of SqlParameter), "", False, True, "") Then
+      If Not Me.mSessionContext.uzn(lTyC, "*", Me.mPriceRules.NombreTabla(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_TyC), String.Format("{0} IN ({1})", lTyC.ArticuloColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode))), New List(Of SqlParameter), "", False, True, "") Then
         Return New ArticleListSet(ArticleListSet.ArticleKind.TyCError)
       End If
-      If Not Me.mSessionContext.uzn(lTyCStock, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_TyC_Stock), String.Format("{0} IN ({1}) AND {2} = @CodigoAlmacen", lTyCStock.ArticuloColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode)), lTyCStock.AlmacenColumn.ColumnName), New List(Of SqlParameter) From {New SqlParameter("@CodigoAlmacen", pCodigoAlmacen)}, "", False, True, "") Then
+      If Not Me.mSessionContext.uzn(lTyCStock, "*", Me.mPriceRules.NombreTabla(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_TyC_Stock), String.Format("{0} IN ({1}) AND {2} = @CodigoAlmacen", lTyCStock.ArticuloColumn.ColumnName, String.Join(",", (From lArt As ExportArticleListDataType In lArticulos Select lArt.ArtCode)), lTyCStock.AlmacenColumn.ColumnName), New List(Of SqlParameter) From {New SqlParameter("@CodigoAlmacen", pCodigoAlmacen)}, "", False, True, "") Then
         Return New ArticleListSet(ArticleListSet.ArticleKind.TyCStockError)
       End If
       ' Only activation rows with Codigo 1 are read, here and for its lines.
-      If Not Me.mSessionContext.uzn(lRebajas, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Activacion_RebajasTyC), String.Format("{0} = 1", lRebajas.CodigoColumn.ColumnName), New List(Of SqlParameter), "", False, True, "") Then
+      If Not Me.mSessionContext.uzn(lRebajas, "*", Me.mPriceRules.NombreTabla(LantaZa.WebLink_Enums.WebLinkTableType.Activacion_RebajasTyC), String.Format("{0} = 1", lRebajas.CodigoColumn.ColumnName), New List(Of SqlParameter), "", False, True, "") Then
         Return New ArticleListSet(ArticleListSet.ArticleKind.SalesError)
       End If
-      If Not Me.mSessionContext.uzn(lRebajasLineas, "*", Me.mPriceRules.uzv(LantaZa.WebLink_Enums.WebLinkTableType.Activacion_RebajasLineasTyC), String.Format("{0} = 1", lRebajasLineas.CodigoColumn.ColumnName), New List(Of SqlParameter), "", False, True, "") Then
+      If Not Me.mSessionContext.uzn(lRebajasLineas, "*", Me.mPriceRules.NombreTabla(LantaZa.WebLink_Enums.WebLinkTableType.Activacion_RebajasLineasTyC), String.Format("{0} = 1", lRebajasLineas.CodigoColumn.ColumnName), New List(Of SqlParameter), "", False, True, "") Then
         Return New ArticleListSet(ArticleListSet.ArticleKind.SalesError)
       End If
     End If

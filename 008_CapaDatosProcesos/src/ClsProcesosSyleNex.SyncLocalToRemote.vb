@@ -90,7 +90,7 @@ Partial Public Class SyleNexPublisher
             Dim _allergens As New List(Of DatosAlergeno)()
             Dim _allergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.bksr(_language.Codigo, _articleRow.Cod_Articulo)
             If _allergenRows IsNot Nothing Then
-                _allergens = _allergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergeno, .Nombre = row.Descripcion}).ToList()
+                _allergens = _allergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                 For Each allergen As DatosAlergeno In _allergens
                     allergen.Icono = Await syp(_connection, allergen.Codigo)
                 Next
@@ -236,7 +236,7 @@ Partial Public Class SyleNexPublisher
                             Dim _menuAllergens As New List(Of DatosAlergeno)()
                             Dim dishAllergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.bksr(_language.Codigo, _menuDishRow.CodPLU)
                             If dishAllergenRows IsNot Nothing Then
-                                _menuAllergens = dishAllergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergeno, .Nombre = row.Descripcion}).ToList()
+                                _menuAllergens = dishAllergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                                 For Each allergen As DatosAlergeno In _menuAllergens
                                     allergen.Icono = Await syp(_connection, allergen.Codigo)
                                 Next
@@ -332,7 +332,7 @@ Partial Public Class SyleNexPublisher
             Dim _supplementAllergens As New List(Of DatosAlergeno)()
             Dim supplementAllergenRows As DsArticulosJalsavelnda.VistaJalsavelndaAlergenosRow() = _catalogRepository.bksr(_language.Codigo, _supplementRow.Cod_Articulo)
             If supplementAllergenRows IsNot Nothing Then
-                _supplementAllergens = supplementAllergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergeno, .Nombre = row.Descripcion}).ToList()
+                _supplementAllergens = supplementAllergenRows.Select(Function(row) New DatosAlergeno() With {.Codigo = row.Cod_Alergia, .Nombre = row.Descripcion}).ToList()
                 For Each allergen As DatosAlergeno In _supplementAllergens
                     allergen.Icono = Await syp(_connection, allergen.Codigo)
                 Next

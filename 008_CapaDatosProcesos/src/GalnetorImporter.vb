@@ -1,6 +1,13 @@
 Partial Public Class GalnetorImporter
 
     ''' <summary>
+    ''' Amount of a digits-only field with two implied decimals: "12345" is 123.45.
+    ''' </summary>
+    Private Shared Function PrecioDesdeDigitos(ByVal pDigitos As String) As Decimal
+        Return CapaUtil.zDecimales.CDecRenverel(pDigitos, 0) / 100
+    End Function
+
+    ''' <summary>
     ''' Receives a progress message. It is raised once per record, just before that record is saved.
     ''' </summary>
     Public Delegate Sub MessageHandler(ByVal mensaje As String)
@@ -304,7 +311,7 @@ Partial Public Class GalnetorImporter
                     End If
                     Continue For
                 Else
-                    Coste = _EANabc(ValorCampo(8))
+                    Coste = PrecioDesdeDigitos(ValorCampo(8))
                 End If
 
                 If Not CapaUtil.zRutinas.IsNumericoPuro(ValorCampo(10)) Then
@@ -313,7 +320,7 @@ Partial Public Class GalnetorImporter
                     End If
                     Continue For
                 Else
-                    Precio = _EANabc(ValorCampo(10))
+                    Precio = PrecioDesdeDigitos(ValorCampo(10))
                 End If
 
                 ' Raised before the save, so a handler also sees codes whose save later fails.
@@ -797,14 +804,14 @@ Partial Public Class GalnetorImporter
                 End If
 
 
-                If Not EsFechaValida(ValorCampo(5)) Then
+                If Not ArticleImporter2.EsFechaValida(ValorCampo(5)) Then
                     If Rapport Then
                         Detalle &= String.Format("LA FECHA INICIAL {0} NO ES VÁLIDA >>> {1}", ValorCampo(5), TextoLinea) & Chr(13) + Chr(10)
                     End If
                     Continue For
                 End If
 
-                If Not EsFechaValida(ValorCampo(6)) Then
+                If Not ArticleImporter2.EsFechaValida(ValorCampo(6)) Then
                     If Rapport Then
                         Detalle &= String.Format("LA FECHA FINAL {0} NO ES VÁLIDA >>> {1}", ValorCampo(6), TextoLinea) & Chr(13) + Chr(10)
                     End If
@@ -831,7 +838,7 @@ Partial Public Class GalnetorImporter
                     End If
                     Continue For
                 Else
-                    precio = _EANabc(ValorCampo(8))
+                    precio = PrecioDesdeDigitos(ValorCampo(8))
                 End If
 
                 '''''''''''''''''''''''''''''''''''''''''''''''''
@@ -1229,14 +1236,14 @@ Partial Public Class GalnetorImporter
                             ValorAux = ValorCampo(9)
                             ' The 8-digit price has two implied decimals. The point is inserted,
                             ' leading zeros are trimmed, a "0" is put back when only the decimals
-                            ' remain, and the point is removed again, so _EANabc always receives
-                            ' digits only. Examples: "00012345" becomes "12345"; "00000050"
+                            ' remain, and the point is removed again, so PrecioDesdeDigitos always
+                            ' receives digits only. Examples: "00012345" becomes "12345"; "00000050"
                             ' becomes "050".
                             ValorAux = ValorAux.Substring(0, 6) & "." & ValorAux.Substring(6, 2)
                             ValorAux = ValorAux.TrimStart("0"c)
                             If ValorAux.Substring(0, 1) = "." Then ValorAux = "0" & ValorAux
                             ValorAux = ValorAux.Replace(".", "")
-                            Precio = _EANabc(ValorAux)
+                            Precio = PrecioDesdeDigitos(ValorAux)
                         End If
 
                         'IVA
@@ -1253,7 +1260,7 @@ Partial Public Class GalnetorImporter
                             ValorAux = ValorAux.TrimStart("0"c)
                             If ValorAux.Substring(0, 1) = "." Then ValorAux = "0" & ValorAux
                             ValorAux = ValorAux.Replace(".", "")
-                            PorIva = _EANabc(ValorAux)
+                            PorIva = PrecioDesdeDigitos(ValorAux)
 
                             ' The rate read from the line must exist in the Iva table. The report
                             ' quotes the raw four-digit field.

@@ -270,38 +270,38 @@ salif:
                     If bcid.Leer(dcodigo_articulo) Then
                         If bsobrearticulos Then
                             ' Sets the date only, with the time at midnight.
-                            bcid.yby.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                            bcid.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
                             ' These comparisons must run before PVP1 to PVP5 are overwritten
                             ' below. They set the label flags only for price levels that really
                             ' change.
-                            If dpvp <> bcid.yby.PVP1 Then
-                                bcid.yby.ArticuloModificado = True
-                                bcid.yby.Es_Modificado_Etiquetas = True
+                            If dpvp <> bcid.Article.PVP1 Then
+                                bcid.Article.ArticuloModificado = True
+                                bcid.Article.Es_Modificado_Etiquetas = True
                             End If
-                            If dpvp <> bcid.yby.PVP1 Then bcid.yby.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                            If dpvp <> bcid.yby.PVP2 Then bcid.yby.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                            If dpvp <> bcid.yby.PVP3 Then bcid.yby.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                            If dpvp <> bcid.yby.PVP4 Then bcid.yby.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                            If dpvp <> bcid.yby.PVP5 Then bcid.yby.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                            If dpvp <> bcid.Article.PVP1 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                            If dpvp <> bcid.Article.PVP2 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                            If dpvp <> bcid.Article.PVP3 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                            If dpvp <> bcid.Article.PVP4 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                            If dpvp <> bcid.Article.PVP5 Then bcid.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
-                            bcid.yby.CodFamilia = dfamilia
-                            bcid.yby.CodSubfamilia = dsubfamilia
-                            bcid.yby.Cod_Depto_Venta = ddepartamento
-                            bcid.yby.Descripcion = sdescripcion_articulo
-                            bcid.yby.Cod_IVA_Compra = dcod_iva
-                            bcid.yby.Codigo_IVA_Venta = dcod_iva
-                            bcid.yby.UPC = dpreciocoste
-                            bcid.yby.PVP1 = dpvp
-                            bcid.yby.PVP2 = dpvp
-                            bcid.yby.PVP3 = dpvp
-                            bcid.yby.PVP4 = dpvp
-                            bcid.yby.PVP5 = dpvp
-                            bcid.yby.Es_Inventariable = True
-                            bcid.yby.Es_Vendible = True
-                            bcid.yby.Es_Articulo_Vendible_TPV = True
-                            bcid.yby.Emitir_Etiqueta = True
-                            bcid.yby.Descripcion_Ticket = sdescripcion_articulo
-                            bcid.yby.Descripcion_Display = sdescripcion_articulo
+                            bcid.Article.CodFamilia = dfamilia
+                            bcid.Article.CodSubfamilia = dsubfamilia
+                            bcid.Article.Cod_Depto_Venta = ddepartamento
+                            bcid.Article.Descripcion = sdescripcion_articulo
+                            bcid.Article.Cod_IVA_Compra = dcod_iva
+                            bcid.Article.Codigo_IVA_Venta = dcod_iva
+                            bcid.Article.UPC = dpreciocoste
+                            bcid.Article.PVP1 = dpvp
+                            bcid.Article.PVP2 = dpvp
+                            bcid.Article.PVP3 = dpvp
+                            bcid.Article.PVP4 = dpvp
+                            bcid.Article.PVP5 = dpvp
+                            bcid.Article.Es_Inventariable = True
+                            bcid.Article.Es_Vendible = True
+                            bcid.Article.Es_Articulo_Vendible_TPV = True
+                            bcid.Article.Emitir_Etiqueta = True
+                            bcid.Article.Descripcion_Ticket = sdescripcion_articulo
+                            bcid.Article.Descripcion_Display = sdescripcion_articulo
                             ' Empty header fields are filled before validation runs.
                             bcid.RellenaNulosCabecera()
                             ' The first row of line set 3 also holds a UPC, which is kept equal to
@@ -333,33 +333,33 @@ salif:
                         bcid.Nuevo(dcodigo_articulo)
                         ' A new article gets every modification and label flag set, because no
                         ' earlier price exists to compare with.
-                        bcid.yby.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
-                        bcid.yby.ArticuloModificado = True
-                        bcid.yby.Es_Modificado_Etiquetas = True
-                        bcid.yby.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                        bcid.yby.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                        bcid.yby.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                        bcid.yby.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                        bcid.yby.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                        bcid.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                        bcid.Article.ArticuloModificado = True
+                        bcid.Article.Es_Modificado_Etiquetas = True
+                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                        bcid.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
-                        bcid.yby.CodFamilia = dfamilia
-                        bcid.yby.CodSubfamilia = dsubfamilia
-                        bcid.yby.Cod_Depto_Venta = ddepartamento
-                        bcid.yby.Descripcion = sdescripcion_articulo
-                        bcid.yby.Cod_IVA_Compra = dcod_iva
-                        bcid.yby.Codigo_IVA_Venta = dcod_iva
-                        bcid.yby.UPC = dpreciocoste
-                        bcid.yby.PVP1 = dpvp
-                        bcid.yby.PVP2 = dpvp
-                        bcid.yby.PVP3 = dpvp
-                        bcid.yby.PVP4 = dpvp
-                        bcid.yby.PVP5 = dpvp
-                        bcid.yby.Es_Inventariable = True
-                        bcid.yby.Es_Vendible = True
-                        bcid.yby.Es_Articulo_Vendible_TPV = True
-                        bcid.yby.Emitir_Etiqueta = True
-                        bcid.yby.Descripcion_Ticket = sdescripcion_articulo
-                        bcid.yby.Descripcion_Display = sdescripcion_articulo
+                        bcid.Article.CodFamilia = dfamilia
+                        bcid.Article.CodSubfamilia = dsubfamilia
+                        bcid.Article.Cod_Depto_Venta = ddepartamento
+                        bcid.Article.Descripcion = sdescripcion_articulo
+                        bcid.Article.Cod_IVA_Compra = dcod_iva
+                        bcid.Article.Codigo_IVA_Venta = dcod_iva
+                        bcid.Article.UPC = dpreciocoste
+                        bcid.Article.PVP1 = dpvp
+                        bcid.Article.PVP2 = dpvp
+                        bcid.Article.PVP3 = dpvp
+                        bcid.Article.PVP4 = dpvp
+                        bcid.Article.PVP5 = dpvp
+                        bcid.Article.Es_Inventariable = True
+                        bcid.Article.Es_Vendible = True
+                        bcid.Article.Es_Articulo_Vendible_TPV = True
+                        bcid.Article.Emitir_Etiqueta = True
+                        bcid.Article.Descripcion_Ticket = sdescripcion_articulo
+                        bcid.Article.Descripcion_Display = sdescripcion_articulo
                         bcid.RellenaNulosCabecera()
                         serr = bcid.ListaErroresValidacion()
                         If serr.Length > 0 Then
@@ -696,12 +696,12 @@ sigl:
 
                 RaiseEvent StatusReported("CREANDO OFERTA PARA EL ARTÍCULO: " & dcodigo_articulo)
                 If oal.Leer(dcodigo_articulo) Then
-                    oal.yby.Fecha_Inicial_Oferta = dfechai
-                    oal.yby.Fecha_Final_Oferta = dfechaf
+                    oal.Article.Fecha_Inicial_Oferta = dfechai
+                    oal.Article.Fecha_Final_Oferta = dfechaf
                     ' Active offer type 1 with a fixed price and zero discount.
-                    oal.yby.Tipo_Oferta_Activa = 1
-                    oal.yby.Oferta1_Precio = dpvp
-                    oal.yby.Oferta1_Dto = 0
+                    oal.Article.Tipo_Oferta_Activa = 1
+                    oal.Article.Oferta1_Precio = dpvp
+                    oal.Article.Oferta1_Dto = 0
                     If Not oal.Grabar(False, True, True, True) Then
                         If bimporta Then
                             sbrapport &= String.Format("SE HA PRODUCIDO UN ERROR AL GRABAR LA OFERTA DEL ARTÍCULO {0} >>> {1}", dcodigo_articulo, slinea) & vbCrLf
@@ -883,7 +883,7 @@ sigl:
                     End If
                     ' Gets the next note number for the series. The number is kept in
                     ' dcodigo_articulo, and 0 means no number can be used.
-                    dcodigo_articulo = dalbal.yab(sserie, "")
+                    dcodigo_articulo = dalbal.SiguienteNumero(sserie, "")
                     If dcodigo_articulo = 0 Then
                         If bimporta Then
                             sbrapport &= String.Format("IMPOSIBLE CREAR EL ALBARÁN DE COMPRA {0}: NO ES POSIBLE PUES O SE HA LLEGADO AL LÍMITE O SE SOBREESCRIBIRÍAN ALBARANES >>> {1}", slinidfac, slinea) & vbCrLf
@@ -893,13 +893,13 @@ sigl:
                     End If
                     RaiseEvent StatusReported("CREANDO ALBARÁN DE COMPRA: " & sserie & "-" & dcodigo_articulo)
                     dalbac.Nuevo(sserie, dcodigo_articulo)
-                    dalbac.xwr.Cod_Proveedor = dproveedor
-                    dalbac.xwr.Fecha_Albaran = dfechal
-                    dalbac.xwr.Fecha_Entrega = dfechal
-                    dalbac.xwr.Cod_Alba_Proveedor = slinidfac
-                    dalbac.xwr.Cod_Almacen = dalmacen
-                    dalbac.xwr.Tipo_Albaran = 1
-                    dalbac.xwr.IVA_Exento = False
+                    dalbac.Cabecera.Cod_Proveedor = dproveedor
+                    dalbac.Cabecera.Fecha_Albaran = dfechal
+                    dalbac.Cabecera.Fecha_Entrega = dfechal
+                    dalbac.Cabecera.Cod_Alba_Proveedor = slinidfac
+                    dalbac.Cabecera.Cod_Almacen = dalmacen
+                    dalbac.Cabecera.Tipo_Albaran = 1
+                    dalbac.Cabecera.IVA_Exento = False
                     dalbac.RellenaNulosCabecera()
                     svalcr = dalbac.ListaErroresValidacion()
                     If svalcr <> "" Then
@@ -940,13 +940,13 @@ sigl:
                     End If
                     Continue For
                 End If
-                If Not oal.yby.Es_Inventariable Then
+                If Not oal.Article.Es_Inventariable Then
                     If bimporta Then
                         sbrapport &= String.Format("EL ARTÍCULO ESPECIFICADO: {0} NO ES INVENTARIABLE.", dcodigo_articulo_alba) & vbCrLf
                     End If
                     Continue For
                 End If
-                salmarticu = oal.yby.Descripcion
+                salmarticu = oal.Article.Descripcion
                 If Not CapaUtil.zRutinas.IsNumericoPuro(sto(5)) Then
                     If bimporta Then
                         sbrapport &= String.Format("EL CAMPO 'CAJAS' {0} NO ES UN NÚMERO ENTERO >>> {1}", sto(5), slinea) & vbCrLf
@@ -1034,7 +1034,7 @@ sigl:
                 alba_row_l.Serie_Albaran = sserie
                 ' Lines take the number of the header created in this file, so they belong to that
                 ' note.
-                alba_row_l.Codigo = dalbac.xwr.Codigo
+                alba_row_l.Codigo = dalbac.Cabecera.Codigo
                 idx += 1
                 alba_row_l.Linea = CInt(idx)
                 alba_row_l.Cod_Articulo = dcodigo_articulo_alba

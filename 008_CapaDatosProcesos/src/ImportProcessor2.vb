@@ -345,59 +345,59 @@ Partial Public Class ImportProcessor2
                               If articles.Leer(articleCode) Then
                                 If overwriteArticles Then
                                   ' Only the date part of today is stored, at midnight.
-                                  articles.yby.FechaUltimaModificacion = New DateTime(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                                  articles.Article.FechaUltimaModificacion = New DateTime(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
 
                                   ' The label flags compare the incoming price with the stored
                                   ' PVP1 to PVP5, so they must run before the price assignments
                                   ' below. If they ran after them, every comparison would see
                                   ' equal values and no flag would be set. Flags are only ever set
                                   ' here, never cleared.
-                                  If salePrice <> articles.yby.PVP1 Then
-                                    articles.yby.ArticuloModificado = True
-                                    articles.yby.Es_Modificado_Etiquetas = True
+                                  If salePrice <> articles.Article.PVP1 Then
+                                    articles.Article.ArticuloModificado = True
+                                    articles.Article.Es_Modificado_Etiquetas = True
                                   End If
 
-                                  If salePrice <> articles.yby.PVP1 Then articles.yby.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                                  If salePrice <> articles.yby.PVP2 Then articles.yby.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                                  If salePrice <> articles.yby.PVP3 Then articles.yby.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                                  If salePrice <> articles.yby.PVP4 Then articles.yby.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                                  If salePrice <> articles.yby.PVP5 Then articles.yby.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                                  If salePrice <> articles.Article.PVP1 Then articles.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                                  If salePrice <> articles.Article.PVP2 Then articles.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                                  If salePrice <> articles.Article.PVP3 Then articles.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                                  If salePrice <> articles.Article.PVP4 Then articles.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                                  If salePrice <> articles.Article.PVP5 Then articles.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
-                                  articles.yby.CodFamilia = familyCode
-                                  articles.yby.CodSubfamilia = subfamily
+                                  articles.Article.CodFamilia = familyCode
+                                  articles.Article.CodSubfamilia = subfamily
                                   ' The sale department is kept on existing articles when the atcu
                                   ' setting is on. New articles always receive the default
                                   ' department.
                                   If Not AppConfig.elr.atcu Then
-                                    articles.yby.Cod_Depto_Venta = department
+                                    articles.Article.Cod_Depto_Venta = department
                                   End If
-                                  articles.yby.Descripcion = description
-                                  articles.yby.Cod_IVA_Compra = vatCode
-                                  articles.yby.Codigo_IVA_Venta = vatCode
-                                  articles.yby.UPC = costPrice
+                                  articles.Article.Descripcion = description
+                                  articles.Article.Cod_IVA_Compra = vatCode
+                                  articles.Article.Codigo_IVA_Venta = vatCode
+                                  articles.Article.UPC = costPrice
                                   ' When Libre1 is set on an existing article, only the price
                                   ' levels enabled by the setting are overwritten. Otherwise all
                                   ' five take the file's sale price. New articles always get all
                                   ' five.
-                                  If articles.yby.Libre1 = True Then
-                                    If updatePrice(1) Then articles.yby.PVP1 = salePrice
-                                    If updatePrice(2) Then articles.yby.PVP2 = salePrice
-                                    If updatePrice(3) Then articles.yby.PVP3 = salePrice
-                                    If updatePrice(4) Then articles.yby.PVP4 = salePrice
-                                    If updatePrice(5) Then articles.yby.PVP5 = salePrice
+                                  If articles.Article.Libre1 = True Then
+                                    If updatePrice(1) Then articles.Article.PVP1 = salePrice
+                                    If updatePrice(2) Then articles.Article.PVP2 = salePrice
+                                    If updatePrice(3) Then articles.Article.PVP3 = salePrice
+                                    If updatePrice(4) Then articles.Article.PVP4 = salePrice
+                                    If updatePrice(5) Then articles.Article.PVP5 = salePrice
                                   Else
-                                    articles.yby.PVP1 = salePrice
-                                    articles.yby.PVP2 = salePrice
-                                    articles.yby.PVP3 = salePrice
-                                    articles.yby.PVP4 = salePrice
-                                    articles.yby.PVP5 = salePrice
+                                    articles.Article.PVP1 = salePrice
+                                    articles.Article.PVP2 = salePrice
+                                    articles.Article.PVP3 = salePrice
+                                    articles.Article.PVP4 = salePrice
+                                    articles.Article.PVP5 = salePrice
                                   End If
-                                  articles.yby.Es_Inventariable = True
-                                  articles.yby.Es_Vendible = True
-                                  articles.yby.Es_Articulo_Vendible_TPV = True
-                                  articles.yby.Emitir_Etiqueta = True
-                                  articles.yby.Descripcion_Ticket = description
-                                  articles.yby.Descripcion_Display = description
+                                  articles.Article.Es_Inventariable = True
+                                  articles.Article.Es_Vendible = True
+                                  articles.Article.Es_Articulo_Vendible_TPV = True
+                                  articles.Article.Emitir_Etiqueta = True
+                                  articles.Article.Descripcion_Ticket = description
+                                  articles.Article.Descripcion_Display = description
 
                                   articles.RellenaNulosCabecera()
                                   validationErrors = articles.ListaErroresValidacion()
@@ -427,33 +427,33 @@ Partial Public Class ImportProcessor2
                                 ' A new article has no earlier prices to compare against, so all
                                 ' five price-level label flags are set.
                                 articles.Nuevo(articleCode)
-                                articles.yby.FechaUltimaModificacion = New DateTime(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                                articles.Article.FechaUltimaModificacion = New DateTime(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
 
-                                articles.yby.ArticuloModificado = True
-                                articles.yby.Es_Modificado_Etiquetas = True
-                                articles.yby.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                                articles.yby.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                                articles.yby.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                                articles.yby.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                                articles.yby.Es_Modificado_Etiquetas_PrecioDto_5 = True
-                                articles.yby.CodFamilia = familyCode
-                                articles.yby.CodSubfamilia = subfamily
-                                articles.yby.Cod_Depto_Venta = department
-                                articles.yby.Descripcion = description
-                                articles.yby.Cod_IVA_Compra = vatCode
-                                articles.yby.Codigo_IVA_Venta = vatCode
-                                articles.yby.UPC = costPrice
-                                articles.yby.PVP1 = salePrice
-                                articles.yby.PVP2 = salePrice
-                                articles.yby.PVP3 = salePrice
-                                articles.yby.PVP4 = salePrice
-                                articles.yby.PVP5 = salePrice
-                                articles.yby.Es_Inventariable = True
-                                articles.yby.Es_Vendible = True
-                                articles.yby.Es_Articulo_Vendible_TPV = True
-                                articles.yby.Emitir_Etiqueta = True
-                                articles.yby.Descripcion_Ticket = description
-                                articles.yby.Descripcion_Display = description
+                                articles.Article.ArticuloModificado = True
+                                articles.Article.Es_Modificado_Etiquetas = True
+                                articles.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                                articles.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                                articles.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                                articles.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                                articles.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                                articles.Article.CodFamilia = familyCode
+                                articles.Article.CodSubfamilia = subfamily
+                                articles.Article.Cod_Depto_Venta = department
+                                articles.Article.Descripcion = description
+                                articles.Article.Cod_IVA_Compra = vatCode
+                                articles.Article.Codigo_IVA_Venta = vatCode
+                                articles.Article.UPC = costPrice
+                                articles.Article.PVP1 = salePrice
+                                articles.Article.PVP2 = salePrice
+                                articles.Article.PVP3 = salePrice
+                                articles.Article.PVP4 = salePrice
+                                articles.Article.PVP5 = salePrice
+                                articles.Article.Es_Inventariable = True
+                                articles.Article.Es_Vendible = True
+                                articles.Article.Es_Articulo_Vendible_TPV = True
+                                articles.Article.Emitir_Etiqueta = True
+                                articles.Article.Descripcion_Ticket = description
+                                articles.Article.Descripcion_Display = description
 
                                 articles.RellenaNulosCabecera()
                                 validationErrors = articles.ListaErroresValidacion()
@@ -819,11 +819,11 @@ Partial Public Class ImportProcessor2
                       ' Only an existing article gets an offer. Offer type 1, with the file's
                       ' price and discount 0, replaces whatever offer the article held.
                       If articles.Leer(code) Then
-                        articles.yby.Fecha_Inicial_Oferta = startDate
-                        articles.yby.Fecha_Final_Oferta = endDate
-                        articles.yby.Tipo_Oferta_Activa = 1
-                        articles.yby.Oferta1_Precio = offerPrice
-                        articles.yby.Oferta1_Dto = 0
+                        articles.Article.Fecha_Inicial_Oferta = startDate
+                        articles.Article.Fecha_Final_Oferta = endDate
+                        articles.Article.Tipo_Oferta_Activa = 1
+                        articles.Article.Oferta1_Precio = offerPrice
+                        articles.Article.Oferta1_Dto = 0
                         If Not articles.Grabar(False, True, True, True) Then
                           If writeReport Then
                             report &= String.Format("SE HA PRODUCIDO UN ERROR AL GRABAR LA OFERTA DEL ARTÍCULO {0} >>> {1}", code, trimmedLine) & vbCrLf
@@ -1003,7 +1003,7 @@ Partial Public Class ImportProcessor2
 
                 ' A number of 0 from yab means no note can be created in this series, and the
                 ' whole file is skipped.
-                Dim noteNumber As Decimal = numbering.yab(series, "")
+                Dim noteNumber As Decimal = numbering.SiguienteNumero(series, "")
                 If noteNumber = 0 Then
                   If writeReport Then
                     report &= String.Format("IMPOSIBLE CREAR EL ALBARÁN DE COMPRA {0}: NO ES POSIBLE PUES O SE HA LLEGADO AL LÍMITE O SE SOBREESCRIBIRÍAN ALBARANES >>> {1}", supplierNoteCode, trimmedLine) & vbCrLf
@@ -1015,13 +1015,13 @@ Partial Public Class ImportProcessor2
                   RaiseEvent Progress("CREANDO ALBARÁN DE COMPRA: " & series & "-" & noteNumber)
 
                   note.Nuevo(series, noteNumber)
-                  note.xwr.Cod_Proveedor = supplier
-                  note.xwr.Fecha_Albaran = noteDate
-                  note.xwr.Fecha_Entrega = noteDate
-                  note.xwr.Cod_Alba_Proveedor = supplierNoteCode
-                  note.xwr.Cod_Almacen = warehouse
-                  note.xwr.Tipo_Albaran = 1
-                  note.xwr.IVA_Exento = False
+                  note.Cabecera.Cod_Proveedor = supplier
+                  note.Cabecera.Fecha_Albaran = noteDate
+                  note.Cabecera.Fecha_Entrega = noteDate
+                  note.Cabecera.Cod_Alba_Proveedor = supplierNoteCode
+                  note.Cabecera.Cod_Almacen = warehouse
+                  note.Cabecera.Tipo_Albaran = 1
+                  note.Cabecera.IVA_Exento = False
                   note.RellenaNulosCabecera()
 
                   errors = note.ListaErroresValidacion()
@@ -1066,7 +1066,7 @@ Partial Public Class ImportProcessor2
                       End If
 
                     Else
-                      Dim description As String = articles.yby.Descripcion
+                      Dim description As String = articles.Article.Descripcion
 
                       If Not CapaUtil.zRutinas.IsNumericoPuro(fields(5)) Then
                         If writeReport Then
@@ -1161,7 +1161,7 @@ Partial Public Class ImportProcessor2
                                   Dim newLine As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_LineasRow
                                   newLine = CType(note.Lin(1).NewRow, CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_LineasRow)
                                   newLine.Serie_Albaran = series
-                                  newLine.Codigo = note.xwr.Codigo
+                                  newLine.Codigo = note.Cabecera.Codigo
                                   lineCount += 1
                                   newLine.Linea = Convert.ToInt32(lineCount)
                                   newLine.Cod_Articulo = articleCode

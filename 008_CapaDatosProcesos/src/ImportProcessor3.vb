@@ -24,7 +24,7 @@ Partial Public Class ImportProcessor3
         '--------------------------------------------------------------------------------------------------------
         ' Artículos
         '--------------------------------------------------------------------------------------------------------
-        If Runtime2.FileSystem.DirectoryExists(articlesPath) Then
+        If My.Computer.FileSystem.DirectoryExists(articlesPath) Then
             Dim familyFileLines() As String
             Dim defaultFamily As Decimal
             Dim defaultSubfamily As Decimal
@@ -32,7 +32,7 @@ Partial Public Class ImportProcessor3
             '--------------------------------------------------------------------------------------------------------
             ' Familia y subfamilia por defecto
             '--------------------------------------------------------------------------------------------------------
-            If Runtime2.FileSystem.FileExists(zClsAplicacion.Rutas.Ampliaciones & "\ZENSALIX-FAM.TXT") Then
+            If My.Computer.FileSystem.FileExists(zClsAplicacion.Rutas.Ampliaciones & "\ZENSALIX-FAM.TXT") Then
                 familyFileLines = Split(zClsAplicacion.FileSystemVB6.ReadAllTextVB6(zClsAplicacion.Rutas.Ampliaciones & "\ZENSALIX-FAM.TXT", 1252), vbNewLine)
                 ' The upper bound must exceed 0, so the file needs at least two lines: the family
                 ' code first and the subfamily code second. Both must convert with CDec. With a
@@ -58,8 +58,8 @@ Partial Public Class ImportProcessor3
             Dim fields(16) As String, altFields(3) As String
             Dim fieldCount As Integer, altFieldCount As Integer
             Dim validationErrors As String
-            Dim vatTable As New DsIva.IvaDataTable
-            Dim vatRow As DsIva.IvaRow
+            Dim vatTable As New CapaDatos.DsIva.IvaDataTable
+            Dim vatRow As CapaDatos.DsIva.IvaRow
             Dim filter As String
             Dim normalVatCode As Decimal, reducedVatCode As Decimal, superReducedVatCode As Decimal, exemptVatCode As Decimal
             Dim normalVatPct As Decimal, reducedVatPct As Decimal, superReducedVatPct As Decimal, exemptVatPct As Decimal
@@ -100,7 +100,7 @@ Partial Public Class ImportProcessor3
             ' exist before any file is opened, even if the files use only some of them.
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, DsIva.IvaRow)
+                vatRow = CType(foundRow, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -110,7 +110,7 @@ Partial Public Class ImportProcessor3
                 If report Then
                     reportText &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbNewLine
                     ' The report is written now because Exit Sub skips the final write at the end.
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             End If
@@ -118,7 +118,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva='" & CStr(reducedVat) & "'"
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, DsIva.IvaRow)
+                vatRow = CType(foundRow, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -127,7 +127,7 @@ Partial Public Class ImportProcessor3
             Else
                 If report Then
                     reportText &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbNewLine
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             End If
@@ -135,7 +135,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva='" & CStr(superReducedVat) & "'"
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, DsIva.IvaRow)
+                vatRow = CType(foundRow, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -144,7 +144,7 @@ Partial Public Class ImportProcessor3
             Else
                 If report Then
                     reportText &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbNewLine
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             End If
@@ -152,7 +152,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva='" & CStr(exemptVat) & "'"
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, DsIva.IvaRow)
+                vatRow = CType(foundRow, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -161,7 +161,7 @@ Partial Public Class ImportProcessor3
             Else
                 If report Then
                     reportText &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbNewLine
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             End If
@@ -176,7 +176,7 @@ Partial Public Class ImportProcessor3
             '--------------------------------------------------------------------------------------------------------
             ' Abrimos cada fichero y creamos el correspondiente artículo
             '--------------------------------------------------------------------------------------------------------
-            files = Runtime2.FileSystem.GetFiles(articlesPath, FileIO.SearchOption.SearchTopLevelOnly, "m" & fileCode & ".*")
+            files = My.Computer.FileSystem.GetFiles(articlesPath, FileIO.SearchOption.SearchTopLevelOnly, "m" & fileCode & ".*")
             ' Field columns are 1-based and inclusive, and each one is cut with Substring(start -
             ' 1, end - start + 1). For example, field 4 is Substring(8, 35). The fields used below
             ' are: 2 for the article code, 4 for the description, 9 for the price, 11 for the VAT
@@ -214,7 +214,7 @@ Partial Public Class ImportProcessor3
                         ' The file is skipped without being renamed, so it stays in place for the
                         ' next run.
                         reportText &= String.Format("EL FICHERO DE ARTÍCULO: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", fileName) & vbNewLine
-                        Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                     End If
                     Continue For
                 End Try
@@ -299,7 +299,7 @@ Partial Public Class ImportProcessor3
                         familyRow = families.FindByCodigo(familyCode)
                         If familyRow Is Nothing Then
                             familyEditor.Nuevo(familyCode)
-                            familyEditor.aiil.Descripcion = "FAMILIA " & familyCode.ToString
+                            familyEditor.Cabecera.Descripcion = "FAMILIA " & familyCode.ToString
                             familyEditor.RellenaNulosCabecera()
                             If familyEditor.Grabar(False, True, True, True) Then
                                 ' The cached row only holds Codigo. It exists so FindByCodigo
@@ -352,7 +352,7 @@ Partial Public Class ImportProcessor3
                         subfamilyRow = subfamilies.FindByCodigo(subfamilyCode)
                         If subfamilyRow Is Nothing Then
                             subfamilyEditor.Nuevo(subfamilyCode)
-                            subfamilyEditor.ajvb.Descripcion = "SUBFAMILIA " & subfamilyCode.ToString
+                            subfamilyEditor.Cabecera.Descripcion = "SUBFAMILIA " & subfamilyCode.ToString
                             subfamilyEditor.RellenaNulosCabecera()
                             If subfamilyEditor.Grabar(False, True, True, True) Then
                                 ' This cached row only marks the subfamily as present for the rest
@@ -386,19 +386,19 @@ Partial Public Class ImportProcessor3
                                 If report Then reportText &= String.Format("EL ARTÍCULO {0} YA EXISTE Y NO SE HA AUTORIZADO SU SOBREESCRITURA >>> {1}", articleCode, line) & vbNewLine
                                 Continue For
                             Else
-                                article.yby.CodFamilia = familyCode
-                                article.yby.CodSubfamilia = subfamilyCode
-                                article.yby.Cod_Depto_Venta = departmentCode
-                                article.yby.Descripcion = description
-                                article.yby.Cod_IVA_Compra = vatCode
-                                article.yby.Codigo_IVA_Venta = vatCode
+                                article.Article.CodFamilia = familyCode
+                                article.Article.CodSubfamilia = subfamilyCode
+                                article.Article.Cod_Depto_Venta = departmentCode
+                                article.Article.Descripcion = description
+                                article.Article.Cod_IVA_Compra = vatCode
+                                article.Article.Codigo_IVA_Venta = vatCode
                                 ' All five sale price tiers get the same imported price.
-                                article.yby.PVP1 = price
-                                article.yby.PVP2 = price
-                                article.yby.PVP3 = price
-                                article.yby.PVP4 = price
-                                article.yby.PVP5 = price
-                                article.yby.Es_Inventariable = True
+                                article.Article.PVP1 = price
+                                article.Article.PVP2 = price
+                                article.Article.PVP3 = price
+                                article.Article.PVP4 = price
+                                article.Article.PVP5 = price
+                                article.Article.Es_Inventariable = True
                                 article.RellenaNulosCabecera()
                                 validationErrors = article.ListaErroresValidacion()
                                 If validationErrors.Length = 0 Then
@@ -416,18 +416,18 @@ Partial Public Class ImportProcessor3
                             End If
                         Else
                             article.Nuevo(articleCode)
-                            article.yby.CodFamilia = familyCode
-                            article.yby.CodSubfamilia = subfamilyCode
-                            article.yby.Cod_Depto_Venta = departmentCode
-                            article.yby.Descripcion = description
-                            article.yby.Cod_IVA_Compra = vatCode
-                            article.yby.Codigo_IVA_Venta = vatCode
-                            article.yby.PVP1 = price
-                            article.yby.PVP2 = price
-                            article.yby.PVP3 = price
-                            article.yby.PVP4 = price
-                            article.yby.PVP5 = price
-                            article.yby.Es_Inventariable = True
+                            article.Article.CodFamilia = familyCode
+                            article.Article.CodSubfamilia = subfamilyCode
+                            article.Article.Cod_Depto_Venta = departmentCode
+                            article.Article.Descripcion = description
+                            article.Article.Cod_IVA_Compra = vatCode
+                            article.Article.Codigo_IVA_Venta = vatCode
+                            article.Article.PVP1 = price
+                            article.Article.PVP2 = price
+                            article.Article.PVP3 = price
+                            article.Article.PVP4 = price
+                            article.Article.PVP5 = price
+                            article.Article.Es_Inventariable = True
                             article.RellenaNulosCabecera()
                             validationErrors = article.ListaErroresValidacion()
                             If validationErrors.Length = 0 Then
@@ -513,7 +513,7 @@ Partial Public Class ImportProcessor3
                 ' The "z" prefix means the file no longer matches "m" & fileCode & ".*" and is not
                 ' imported twice. Files that could not be read skip this rename, so they are tried
                 ' again next run. Files with rejected lines are renamed all the same.
-                Runtime2.FileSystem.RenameFile(fileName, "z" & Runtime2.FileSystem.GetName(fileName))
+                My.Computer.FileSystem.RenameFile(fileName, "z" & My.Computer.FileSystem.GetName(fileName))
 
             Next
 
@@ -523,7 +523,7 @@ Partial Public Class ImportProcessor3
             If report Then
                 ' WriteAllText with append False replaces the whole report file with this method's
                 ' text.
-                Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
             End If
 
         End If
@@ -548,7 +548,7 @@ Partial Public Class ImportProcessor3
         Dim fieldCount As Integer, fileName As String, article As ArticuloMantenimiento
         Dim files As System.Collections.ObjectModel.ReadOnlyCollection(Of String)
 
-        If Runtime2.FileSystem.DirectoryExists(offersPath) Then
+        If My.Computer.FileSystem.DirectoryExists(offersPath) Then
             Dim offersAdapter As New zTableAdapter
             Dim articlesAdapter As New zTableAdapter
 
@@ -562,7 +562,7 @@ Partial Public Class ImportProcessor3
                 reportText &= "*OFERTAS*" & vbNewLine
             End If
 
-            files = Runtime2.FileSystem.GetFiles(offersPath, FileIO.SearchOption.SearchTopLevelOnly, "tv" & fileCode & ".*")
+            files = My.Computer.FileSystem.GetFiles(offersPath, FileIO.SearchOption.SearchTopLevelOnly, "tv" & fileCode & ".*")
 
             ' The fields used are: 2 for the article code, 4 for the price (ten digits), and 7 and
             ' 8 for the start and end dates, each eight digits in year, month, day order. A
@@ -584,7 +584,7 @@ Partial Public Class ImportProcessor3
                 Catch ex As Exception
                     If report Then
                         reportText &= String.Format("EL FICHERO DE OFERTAS: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", fileName) & vbNewLine
-                        Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                     End If
                     Continue For
                 End Try
@@ -681,11 +681,11 @@ Partial Public Class ImportProcessor3
                             ' Offer slot 1 is overwritten with this price and no discount, and
                             ' offer type 1 is made active. Any offer the article had before is
                             ' replaced.
-                            article.yby.Fecha_Inicial_Oferta = startDate
-                            article.yby.Fecha_Final_Oferta = endDate
-                            article.yby.Tipo_Oferta_Activa = 1
-                            article.yby.Oferta1_Precio = offerPrice
-                            article.yby.Oferta1_Dto = 0
+                            article.Article.Fecha_Inicial_Oferta = startDate
+                            article.Article.Fecha_Final_Oferta = endDate
+                            article.Article.Tipo_Oferta_Activa = 1
+                            article.Article.Oferta1_Precio = offerPrice
+                            article.Article.Oferta1_Dto = 0
 
                             If Not article.Grabar(False, True, True, True) Then
                                 If report Then reportText &= String.Format("SE HA PRODUCIDO UN ERROR AL GRABAR LA OFERTA DEL ARTÍCULO {0} >>> {1}", articleCode, line) & vbNewLine
@@ -697,12 +697,12 @@ Partial Public Class ImportProcessor3
 
                 ' Renaming with the "z" prefix takes the file out of the "tv" pattern. Files that
                 ' could not be read are not renamed and are retried.
-                Runtime2.FileSystem.RenameFile(fileName, "z" & Runtime2.FileSystem.GetName(fileName))
+                My.Computer.FileSystem.RenameFile(fileName, "z" & My.Computer.FileSystem.GetName(fileName))
 
             Next
 
             If report Then
-                Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
             End If
         End If
 
@@ -725,7 +725,7 @@ Partial Public Class ImportProcessor3
         supplierCode = config.AlbaCProveedor
         warehouseCode = config.AlbaCAlmacen
 
-        If Runtime2.FileSystem.DirectoryExists(notesPath) Then
+        If My.Computer.FileSystem.DirectoryExists(notesPath) Then
             Dim adapter As New zTableAdapter
             Dim fileText As String, line As String
             Dim lines() As String
@@ -737,8 +737,8 @@ Partial Public Class ImportProcessor3
             Dim headerFieldCount As Integer, lineFieldCount As Integer
             Dim validationErrors As String, fileName As String
             Dim vatAdapter As New zTableAdapter
-            Dim vatTable As New DsIva.IvaDataTable
-            Dim vatRow As DsIva.IvaRow
+            Dim vatTable As New CapaDatos.DsIva.IvaDataTable
+            Dim vatRow As CapaDatos.DsIva.IvaRow
             Dim supplierNoteNumber As String = ""
             Dim noteDate As Date
             Dim note As New PriceUpdater2(True, False)
@@ -760,7 +760,7 @@ Partial Public Class ImportProcessor3
             If Not supplier.Leer(supplierCode) Then
                 If report Then
                     reportText &= String.Format("EL PROVEEDOR ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", supplierCode) & vbNewLine
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             Else
@@ -768,7 +768,7 @@ Partial Public Class ImportProcessor3
                 If Not warehouse.Leer(warehouseCode) Then
                     If report Then
                         reportText &= String.Format("EL ALMACÉN ESPECIFICADO POR DEFECTO: {0} NO EXISTE.", warehouseCode) & vbNewLine
-                        Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                     End If
                     Exit Sub
                 End If
@@ -794,7 +794,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva=" & CStr(normalVat)
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, DsIva.IvaRow)
+                vatRow = CType(foundRow, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -803,7 +803,7 @@ Partial Public Class ImportProcessor3
             Else
                 If report Then
                     reportText &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbNewLine
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             End If
@@ -811,7 +811,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva=" & CStr(reducedVat)
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, DsIva.IvaRow)
+                vatRow = CType(foundRow, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -820,7 +820,7 @@ Partial Public Class ImportProcessor3
             Else
                 If report Then
                     reportText &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbNewLine
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             End If
@@ -828,7 +828,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva=" & CStr(superReducedVat)
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, DsIva.IvaRow)
+                vatRow = CType(foundRow, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -837,7 +837,7 @@ Partial Public Class ImportProcessor3
             Else
                 If report Then
                     reportText &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbNewLine
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             End If
@@ -845,7 +845,7 @@ Partial Public Class ImportProcessor3
             filter = "Iva=" & CStr(exemptVat)
             vatRow = Nothing
             For Each foundRow As DataRow In vatTable.Select(filter)
-                vatRow = CType(foundRow, DsIva.IvaRow)
+                vatRow = CType(foundRow, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -854,7 +854,7 @@ Partial Public Class ImportProcessor3
             Else
                 If report Then
                     reportText &= String.Format("ALGUNO DE LOS IVA'S NECESARIOS NO EXISTE EN LA TABLA DE IVA.") & vbNewLine
-                    Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                    My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                 End If
                 Exit Sub
             End If
@@ -862,7 +862,7 @@ Partial Public Class ImportProcessor3
             '--------------------------------------------------------------------------------------------------------
             ' Abrimos cada fichero y procesamos las líneas
             '--------------------------------------------------------------------------------------------------------
-            files = Runtime2.FileSystem.GetFiles(notesPath, FileIO.SearchOption.SearchTopLevelOnly, "v" & fileCode & "*.*")
+            files = My.Computer.FileSystem.GetFiles(notesPath, FileIO.SearchOption.SearchTopLevelOnly, "v" & fileCode & "*.*")
             ' For header records, field 3 is the supplier's note number and field 5 is the note
             ' date. A trimmed C line must reach column 26.
             headerStart(1) = 1 : headerEnd(1) = 1          'clave
@@ -895,7 +895,7 @@ Partial Public Class ImportProcessor3
                 Catch ex As Exception
                     If report Then
                         reportText &= String.Format("EL FICHERO DE ALBARANES DE COMPRA: {0} ES DEMASIADO GRANDE O ERRÓNEO Y NO SERÁ PROCESADO.", fileName) & vbNewLine
-                        Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                        My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                     End If
                     noteFailed = True
                     Continue For
@@ -928,7 +928,7 @@ Partial Public Class ImportProcessor3
                                     noteFailed = True
                                     If report Then
                                         reportText &= String.Format("LA FECHA DEL ALBARÁN DE COMPRA: {0} ES INCORRECTA >>> {1}", headerFields(5), line) & vbNewLine
-                                        Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                                        My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
                                     End If
                                     Exit For
                                 End If
@@ -939,7 +939,7 @@ Partial Public Class ImportProcessor3
                                 supplierNoteNumber = headerFields(3)
 
                                 'buscamos el número para el albarán
-                                noteNumber = numberFinder.yab(serie, "")
+                                noteNumber = numberFinder.SiguienteNumero(serie, "")
 
                                 ' A result of zero means no note number can be given in this
                                 ' series. The whole file is abandoned and nothing is saved for it.
@@ -952,13 +952,13 @@ Partial Public Class ImportProcessor3
                                 'CREAMOS LA TABLA DE ALBARANES DE COMPRA
                                 note.Nuevo(serie, noteNumber)
 
-                                note.xwr.Cod_Proveedor = supplierCode                       'GUARDAMOS EL CODIGO DE PROVEEDOR
-                                note.xwr.Fecha_Albaran = noteDate                           'GUARDAMOS LA FECHA DEL ALBARÁN
-                                note.xwr.Fecha_Entrega = noteDate
-                                note.xwr.Cod_Alba_Proveedor = supplierNoteNumber            'GUARDAMOS EL Nº DE ALBARÁN DEL PROVEEDOR
-                                note.xwr.Cod_Almacen = warehouseCode                        'GUARDAMOS EL CODIGO DEL ALMACÉN
-                                note.xwr.Tipo_Albaran = 1                                   'GUARDAMOS EL TIPO DE ALBARÁN
-                                note.xwr.IVA_Exento = False
+                                note.Cabecera.Cod_Proveedor = supplierCode                       'GUARDAMOS EL CODIGO DE PROVEEDOR
+                                note.Cabecera.Fecha_Albaran = noteDate                           'GUARDAMOS LA FECHA DEL ALBARÁN
+                                note.Cabecera.Fecha_Entrega = noteDate
+                                note.Cabecera.Cod_Alba_Proveedor = supplierNoteNumber            'GUARDAMOS EL Nº DE ALBARÁN DEL PROVEEDOR
+                                note.Cabecera.Cod_Almacen = warehouseCode                        'GUARDAMOS EL CODIGO DEL ALMACÉN
+                                note.Cabecera.Tipo_Albaran = 1                                   'GUARDAMOS EL TIPO DE ALBARÁN
+                                note.Cabecera.IVA_Exento = False
                                 note.RellenaNulosCabecera()
 
                                 'SI SE PRODUCE ERROR DE VALIDACIÓN, TERMINA Y NO GRABA EL ALBARÁN
@@ -1000,7 +1000,7 @@ Partial Public Class ImportProcessor3
                                     If report Then reportText &= String.Format("EL ARTÍCULO {0} NO EXISTE EN LA BASE DE DATOS >>> {1}", articleCode, line) & vbNewLine
                                     Continue For
                                 End If
-                                If Not article.yby.Es_Inventariable Then
+                                If Not article.Article.Es_Inventariable Then
                                     If report Then reportText &= String.Format("EL ARTÍCULO {0} NO ES INVENTARIABLE >>> {1}", articleCode, line) & vbNewLine
                                     Continue For
                                 End If
@@ -1058,7 +1058,7 @@ Partial Public Class ImportProcessor3
                                 noteLine = CType(note.Lin(1).NewRow, DsAlbaranesC.AlbaranesC_LineasRow)
 
                                 noteLine.Serie_Albaran = serie                               'SERIE DEL ALBARÁN
-                                noteLine.Codigo = note.xwr.Codigo                            'NUMERO DEL ALBARÁN
+                                noteLine.Codigo = note.Cabecera.Codigo                            'NUMERO DEL ALBARÁN
                                 lineNumber += 1
                                 ' lineNumber counts the rows of one note and is stored as an
                                 ' Integer.
@@ -1122,12 +1122,12 @@ Partial Public Class ImportProcessor3
                 ' again. This runs even when noteFailed is set by a bad header date, a missing
                 ' note number or header validation, so those files are not retried. Only
                 ' unreadable files and notes that fail the final validation keep their names.
-                Runtime2.FileSystem.RenameFile(fileName, "z" & Runtime2.FileSystem.GetName(fileName))
+                My.Computer.FileSystem.RenameFile(fileName, "z" & My.Computer.FileSystem.GetName(fileName))
 
             Next
 
             If report Then
-                Runtime2.FileSystem.WriteAllText(reportFile, reportText, False)
+                My.Computer.FileSystem.WriteAllText(reportFile, reportText, False)
             End If
 
         End If

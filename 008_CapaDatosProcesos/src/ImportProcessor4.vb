@@ -42,7 +42,7 @@ Partial Public Class ImportProcessor4
         Dim precio As Decimal
         Dim field_strings As String()
         '--------------------------------------------
-        Dim dt_iva As New DsIva.IvaDataTable
+        Dim dt_iva As New CapaDatos.DsIva.IvaDataTable
         Dim filter_string As String
         Dim codigo4 As Decimal
         Dim codigo5 As Decimal
@@ -87,7 +87,7 @@ Partial Public Class ImportProcessor4
         zt.Fill(dt_iva, "*", "Iva", "", "Codigo", False, True, "")
 
         filter_string = "Iva='" & CodigoIva4 & "'"
-        Dim aquesta_row_iva As DsIva.IvaRow = Nothing
+        Dim aquesta_row_iva As CapaDatos.DsIva.IvaRow = Nothing
         ' For Each with Exit For keeps the first matching row. When nothing matches, the variable
         ' keeps the Nothing set just above and the import stops.
         For Each aquesta_row_iva In dt_iva.Select(filter_string)
@@ -272,9 +272,9 @@ Partial Public Class ImportProcessor4
                     If field_strings.GetUpperBound(0) >= 4 AndAlso field_strings(0) = "DET" Then
                         codigo_articulo = CDec(field_strings(1))
                         If Not lPrecioConIVA Then
-                            precio = CapaUtil.zDecimales.CDecBdp(field_strings(3), 0)
+                            precio = CapaUtil.zDecimales.CDecRenverel(field_strings(3), 0)
                         Else
-                            precio = CapaUtil.zDecimales.CDecBdp(field_strings(4), 0)
+                            precio = CapaUtil.zDecimales.CDecRenverel(field_strings(4), 0)
                         End If
 
                         ' When a code appears in several price lines or files, the price read last
@@ -352,19 +352,19 @@ Partial Public Class ImportProcessor4
                                             Exit For
                                         Next
                                         If coeff_fam > 0 Then
-                                            art.yby.CodFamilia = coeff_fam
+                                            art.Article.CodFamilia = coeff_fam
                                         Else
-                                            art.yby.CodFamilia = lFamArticulos
+                                            art.Article.CodFamilia = lFamArticulos
                                         End If
 
-                                        art.yby.CodSubfamilia = lSubfamArticulos
-                                        art.yby.Cod_Depto_Venta = lDeptoArticulos
+                                        art.Article.CodSubfamilia = lSubfamArticulos
+                                        art.Article.Cod_Depto_Venta = lDeptoArticulos
 
                                         lCampoDescripcion = field_strings(3).Trim
                                         ' The description is cut to 40 characters; a 52-character
                                         ' text keeps its first 40.
                                         If lCampoDescripcion.Length > 40 Then lCampoDescripcion = lCampoDescripcion.Substring(0, 40)
-                                        art.yby.Descripcion = lCampoDescripcion
+                                        art.Article.Descripcion = lCampoDescripcion
                                         ' Letter to VAT code: A uses CodigoIva4, M CodigoIva10, X
                                         ' CodigoIva21, B CodigoIva0 and E CodigoIva5. The same
                                         ' code is set for purchase and sale.
@@ -373,8 +373,8 @@ Partial Public Class ImportProcessor4
                                         If field_strings(6) = "X" Then cod_iva = codigo21
                                         If field_strings(6) = "B" Then cod_iva = codigo0
                                         If field_strings(6) = "E" Then cod_iva = codigo5
-                                        art.yby.Cod_IVA_Compra = cod_iva
-                                        art.yby.Codigo_IVA_Venta = cod_iva
+                                        art.Article.Cod_IVA_Compra = cod_iva
+                                        art.Article.Codigo_IVA_Venta = cod_iva
                                         ' A missing price skips the line before Grabar, so the
                                         ' stored article is left as it was.
                                         If hash_prices.ContainsKey(codigo_articulo) Then
@@ -387,16 +387,16 @@ Partial Public Class ImportProcessor4
                                             Continue For
                                         End If
                                         ' The single imported price fills all five price levels.
-                                        art.yby.PVP1 = precio
-                                        art.yby.PVP2 = precio
-                                        art.yby.PVP3 = precio
-                                        art.yby.PVP4 = precio
-                                        art.yby.PVP5 = precio
-                                        art.yby.Es_Inventariable = True
+                                        art.Article.PVP1 = precio
+                                        art.Article.PVP2 = precio
+                                        art.Article.PVP3 = precio
+                                        art.Article.PVP4 = precio
+                                        art.Article.PVP5 = precio
+                                        art.Article.Es_Inventariable = True
 
-                                        art.yby.Descripcion_Ticket = field_strings(44)
-                                        art.yby.Descripcion_Display = field_strings(44)
-                                        art.yby.Descripcion_Cocina = field_strings(44)
+                                        art.Article.Descripcion_Ticket = field_strings(44)
+                                        art.Article.Descripcion_Display = field_strings(44)
+                                        art.Article.Descripcion_Cocina = field_strings(44)
 
                                         ' Runs before ListaErroresValidacion, so validation sees
                                         ' the header after this step.
@@ -450,35 +450,35 @@ Partial Public Class ImportProcessor4
                                         Exit For
                                     Next
                                     If coeff_fam > 0 Then
-                                        art.yby.CodFamilia = coeff_fam
+                                        art.Article.CodFamilia = coeff_fam
                                     Else
-                                        art.yby.CodFamilia = lFamArticulos
+                                        art.Article.CodFamilia = lFamArticulos
                                     End If
 
-                                    art.yby.CodSubfamilia = lSubfamArticulos
-                                    art.yby.Cod_Depto_Venta = lDeptoArticulos
+                                    art.Article.CodSubfamilia = lSubfamArticulos
+                                    art.Article.Cod_Depto_Venta = lDeptoArticulos
 
                                     lCampoDescripcion = field_strings(3).Trim
                                     If lCampoDescripcion.Length > 40 Then lCampoDescripcion = lCampoDescripcion.Substring(0, 40)
-                                    art.yby.Descripcion = lCampoDescripcion
+                                    art.Article.Descripcion = lCampoDescripcion
                                     If field_strings(6) = "A" Then cod_iva = codigo4
                                     If field_strings(6) = "M" Then cod_iva = codigo10
                                     If field_strings(6) = "X" Then cod_iva = codigo21
                                     If field_strings(6) = "B" Then cod_iva = codigo0
                                     If field_strings(6) = "E" Then cod_iva = codigo5
-                                    art.yby.Cod_IVA_Compra = cod_iva
-                                    art.yby.Codigo_IVA_Venta = cod_iva
+                                    art.Article.Cod_IVA_Compra = cod_iva
+                                    art.Article.Codigo_IVA_Venta = cod_iva
 
-                                    art.yby.PVP1 = precio
-                                    art.yby.PVP2 = precio
-                                    art.yby.PVP3 = precio
-                                    art.yby.PVP4 = precio
-                                    art.yby.PVP5 = precio
-                                    art.yby.Es_Inventariable = True
+                                    art.Article.PVP1 = precio
+                                    art.Article.PVP2 = precio
+                                    art.Article.PVP3 = precio
+                                    art.Article.PVP4 = precio
+                                    art.Article.PVP5 = precio
+                                    art.Article.Es_Inventariable = True
 
-                                    art.yby.Descripcion_Ticket = field_strings(44)
-                                    art.yby.Descripcion_Display = field_strings(44)
-                                    art.yby.Descripcion_Cocina = field_strings(44)
+                                    art.Article.Descripcion_Ticket = field_strings(44)
+                                    art.Article.Descripcion_Display = field_strings(44)
+                                    art.Article.Descripcion_Cocina = field_strings(44)
 
                                     art.RellenaNulosCabecera()
 
@@ -661,7 +661,7 @@ Partial Public Class ImportProcessor4
         '---------------------------------------
 
         Dim zt As New CapaUtil.zTableAdapter
-        Dim dt_iva As New DsIva.IvaDataTable
+        Dim dt_iva As New CapaDatos.DsIva.IvaDataTable
         Dim filter_string As String
         Dim codigo4, iva4 As Decimal
         Dim codigo5, iva5 As Decimal
@@ -683,7 +683,7 @@ Partial Public Class ImportProcessor4
             eltxt += "*ALBARANES DE COMPRA*" & vbCrLf
         End If
 
-        Dim aquesta_row_iva As DsIva.IvaRow
+        Dim aquesta_row_iva As CapaDatos.DsIva.IvaRow
 
         'Comprobar Proveedor
         Dim nProveedor As New SupplierReader
@@ -853,7 +853,7 @@ Partial Public Class ImportProcessor4
                                     Exit For
                                 Else
                                     'Encabezamiento estándar de la ficha
-                                    Dim paciencia As Decimal = cab_cfgFacturaC_alba_compra2.yab(idserie, "")
+                                    Dim paciencia As Decimal = cab_cfgFacturaC_alba_compra2.SiguienteNumero(idserie, "")
                                     ' A zero result means no number is available. The file is not
                                     ' saved but is still renamed.
                                     If paciencia = 0 Then
@@ -864,15 +864,15 @@ Partial Public Class ImportProcessor4
                                         Exit For
                                     Else
                                         cab_cfgFacturaC_alba_compra.Nuevo(idserie, paciencia)
-                                        cab_cfgFacturaC_alba_compra.xwr.Cod_Proveedor = lAlbaCProveedor
+                                        cab_cfgFacturaC_alba_compra.Cabecera.Cod_Proveedor = lAlbaCProveedor
                                         ' The header date is used for both the note date and the
                                         ' delivery date.
-                                        cab_cfgFacturaC_alba_compra.xwr.Fecha_Albaran = esFechaCorrecta
-                                        cab_cfgFacturaC_alba_compra.xwr.Fecha_Entrega = esFechaCorrecta
-                                        cab_cfgFacturaC_alba_compra.xwr.Cod_Alba_Proveedor = ""
-                                        cab_cfgFacturaC_alba_compra.xwr.Cod_Almacen = lAlbaCAlmacen
-                                        cab_cfgFacturaC_alba_compra.xwr.Tipo_Albaran = 1
-                                        cab_cfgFacturaC_alba_compra.xwr.IVA_Exento = False
+                                        cab_cfgFacturaC_alba_compra.Cabecera.Fecha_Albaran = esFechaCorrecta
+                                        cab_cfgFacturaC_alba_compra.Cabecera.Fecha_Entrega = esFechaCorrecta
+                                        cab_cfgFacturaC_alba_compra.Cabecera.Cod_Alba_Proveedor = ""
+                                        cab_cfgFacturaC_alba_compra.Cabecera.Cod_Almacen = lAlbaCAlmacen
+                                        cab_cfgFacturaC_alba_compra.Cabecera.Tipo_Albaran = 1
+                                        cab_cfgFacturaC_alba_compra.Cabecera.IVA_Exento = False
                                         cab_cfgFacturaC_alba_compra.RellenaNulosCabecera()
                                         'VALIDAR CABECERA
                                         Dim lErrores = cab_cfgFacturaC_alba_compra.ListaErroresValidacion()
@@ -930,7 +930,7 @@ Partial Public Class ImportProcessor4
 
                             ' Each rejected line is reported and skipped, and reading continues
                             ' with the next line.
-                            If ArtA.yby.Es_Inventariable = False Then
+                            If ArtA.Article.Es_Inventariable = False Then
                                 If lRapport Then
                                     eltxt += String.Format("EL ARTÍCULO {0} NO ES INVENTARIABLE >>> {1}", lCodArticulo, precArray) & vbCrLf
                                 End If
@@ -939,7 +939,7 @@ Partial Public Class ImportProcessor4
 
                             ' The line description comes from the article record, not from the
                             ' file.
-                            lDescripcion = ArtA.yby.Descripcion
+                            lDescripcion = ArtA.Article.Descripcion
 
                             If Not zDecimales.TryParseRenverel(beca(8), lUnidades) Then
                                 If lRapport Then
@@ -974,7 +974,7 @@ Partial Public Class ImportProcessor4
 
                             Dim albenl_albaran_compra = CType(cab_cfgFacturaC_alba_compra.Lin(1).NewRow, DsAlbaranesC.AlbaranesC_LineasRow)
                             albenl_albaran_compra.Serie_Albaran = idserie
-                            albenl_albaran_compra.Codigo = cab_cfgFacturaC_alba_compra.xwr.Codigo
+                            albenl_albaran_compra.Codigo = cab_cfgFacturaC_alba_compra.Cabecera.Codigo
                             linea = linea + 1
                             albenl_albaran_compra.Linea = Convert.ToInt32(linea)
                             albenl_albaran_compra.Cod_Articulo = lCodArticulo

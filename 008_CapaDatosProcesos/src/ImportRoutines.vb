@@ -34,8 +34,8 @@ Partial Public Class ImportRoutines
             Dim articleCode As Decimal
             Dim minFields As Integer
             Dim validationErrors As String
-            Dim vatTable As New DsIva.IvaDataTable()
-            Dim vatRow As DsIva.IvaRow
+            Dim vatTable As New CapaDatos.DsIva.IvaDataTable()
+            Dim vatRow As CapaDatos.DsIva.IvaRow
             Dim filter As String
             Dim vatCodeA, vatCodeM, vatCodeB, vatCodeX, vatCodeE, vatCodeG, vatCodeH As Decimal
             Dim fileName As String
@@ -64,7 +64,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateA) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, DsIva.IvaRow)
+                vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -80,7 +80,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateM) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, DsIva.IvaRow)
+                vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -96,7 +96,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateX) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, DsIva.IvaRow)
+                vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -112,7 +112,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateB) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, DsIva.IvaRow)
+                vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -128,7 +128,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateE) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, DsIva.IvaRow)
+                vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -144,7 +144,7 @@ Partial Public Class ImportRoutines
             filter = "Iva='" & CStr(vatRateG) & "'"
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, DsIva.IvaRow)
+                vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -160,7 +160,7 @@ Partial Public Class ImportRoutines
             filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateH)
             vatRow = Nothing
             For Each row As DataRow In vatTable.Select(filter)
-                vatRow = CType(row, DsIva.IvaRow)
+                vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                 Exit For
             Next
             If vatRow IsNot Nothing Then
@@ -239,9 +239,9 @@ Partial Public Class ImportRoutines
                                 ' Field 3 is read when prices are kept without VAT and field 4
                                 ' when they include it.
                                 If Not pricesIncludeVat Then
-                                    price = CapaUtil.zDecimales.CDecBdp(priceFields(3), 0)
+                                    price = CapaUtil.zDecimales.CDecRenverel(priceFields(3), 0)
                                 Else
-                                    price = CapaUtil.zDecimales.CDecBdp(priceFields(4), 0)
+                                    price = CapaUtil.zDecimales.CDecRenverel(priceFields(4), 0)
                                 End If
                                 ' The last price seen wins. If code 1001 appears first at 2.50 and
                                 ' later at 2.75, in the same file or a later one, 2.75 is used.
@@ -306,21 +306,21 @@ Partial Public Class ImportRoutines
                                                 Exit For
                                             Next
                                             If familyCode > 0 Then
-                                                article.yby.CodFamilia = familyCode
+                                                article.Article.CodFamilia = familyCode
                                             Else
-                                                article.yby.CodFamilia = defaultFamily
+                                                article.Article.CodFamilia = defaultFamily
                                             End If
                                             ' Subfamily and department always come from the
                                             ' settings, never from the file.
-                                            article.yby.CodSubfamilia = defaultSubfamily
-                                            article.yby.Cod_Depto_Venta = defaultDepartment
+                                            article.Article.CodSubfamilia = defaultSubfamily
+                                            article.Article.Cod_Depto_Venta = defaultDepartment
                                             description = fields(3).Trim()
                                             ' A 52-character description keeps its first 40
                                             ' characters.
                                             If description.Length > 40 Then
                                                 description = description.Substring(0, 40)
                                             End If
-                                            article.yby.Descripcion = description
+                                            article.Article.Descripcion = description
                                             If fields(6) = "A" Then
                                                 vatCode = vatCodeA
                                             End If
@@ -344,8 +344,8 @@ Partial Public Class ImportRoutines
                                             End If
                                             ' The same code is used for both purchase and sale
                                             ' VAT.
-                                            article.yby.Cod_IVA_Compra = vatCode
-                                            article.yby.Codigo_IVA_Venta = vatCode
+                                            article.Article.Cod_IVA_Compra = vatCode
+                                            article.Article.Codigo_IVA_Venta = vatCode
                                             ' With no price the line is skipped and nothing is
                                             ' saved, even though the fields above were already set
                                             ' on the loaded article in memory.
@@ -359,15 +359,15 @@ Partial Public Class ImportRoutines
                                                 Continue For
                                             End If
                                             ' One price fills all five price levels.
-                                            article.yby.PVP1 = price
-                                            article.yby.PVP2 = price
-                                            article.yby.PVP3 = price
-                                            article.yby.PVP4 = price
-                                            article.yby.PVP5 = price
-                                            article.yby.Es_Inventariable = True
-                                            article.yby.Descripcion_Ticket = fields(44)
-                                            article.yby.Descripcion_Display = fields(44)
-                                            article.yby.Descripcion_Cocina = fields(44)
+                                            article.Article.PVP1 = price
+                                            article.Article.PVP2 = price
+                                            article.Article.PVP3 = price
+                                            article.Article.PVP4 = price
+                                            article.Article.PVP5 = price
+                                            article.Article.Es_Inventariable = True
+                                            article.Article.Descripcion_Ticket = fields(44)
+                                            article.Article.Descripcion_Display = fields(44)
+                                            article.Article.Descripcion_Cocina = fields(44)
                                             article.RellenaNulosCabecera()
                                             validationErrors = article.ListaErroresValidacion()
                                             If validationErrors.Length = 0 Then
@@ -409,17 +409,17 @@ Partial Public Class ImportRoutines
                                             Exit For
                                         Next
                                         If familyCode > 0 Then
-                                            article.yby.CodFamilia = familyCode
+                                            article.Article.CodFamilia = familyCode
                                         Else
-                                            article.yby.CodFamilia = defaultFamily
+                                            article.Article.CodFamilia = defaultFamily
                                         End If
-                                        article.yby.CodSubfamilia = defaultSubfamily
-                                        article.yby.Cod_Depto_Venta = defaultDepartment
+                                        article.Article.CodSubfamilia = defaultSubfamily
+                                        article.Article.Cod_Depto_Venta = defaultDepartment
                                         description = fields(3).Trim()
                                         If description.Length > 40 Then
                                             description = description.Substring(0, 40)
                                         End If
-                                        article.yby.Descripcion = description
+                                        article.Article.Descripcion = description
                                         If fields(6) = "A" Then
                                             vatCode = vatCodeA
                                         End If
@@ -441,17 +441,17 @@ Partial Public Class ImportRoutines
                                         If fields(6) = "H" Then
                                             vatCode = vatCodeH
                                         End If
-                                        article.yby.Cod_IVA_Compra = vatCode
-                                        article.yby.Codigo_IVA_Venta = vatCode
-                                        article.yby.PVP1 = price
-                                        article.yby.PVP2 = price
-                                        article.yby.PVP3 = price
-                                        article.yby.PVP4 = price
-                                        article.yby.PVP5 = price
-                                        article.yby.Es_Inventariable = True
-                                        article.yby.Descripcion_Ticket = fields(44)
-                                        article.yby.Descripcion_Display = fields(44)
-                                        article.yby.Descripcion_Cocina = fields(44)
+                                        article.Article.Cod_IVA_Compra = vatCode
+                                        article.Article.Codigo_IVA_Venta = vatCode
+                                        article.Article.PVP1 = price
+                                        article.Article.PVP2 = price
+                                        article.Article.PVP3 = price
+                                        article.Article.PVP4 = price
+                                        article.Article.PVP5 = price
+                                        article.Article.Es_Inventariable = True
+                                        article.Article.Descripcion_Ticket = fields(44)
+                                        article.Article.Descripcion_Display = fields(44)
+                                        article.Article.Descripcion_Cocina = fields(44)
                                         article.RellenaNulosCabecera()
                                         validationErrors = article.ListaErroresValidacion()
                                         If validationErrors.Length = 0 Then
@@ -609,8 +609,8 @@ Partial Public Class ImportRoutines
             Dim minHeaderFields, minLineFields As Integer
             Dim validationErrors, fileName As String
             Dim vatAdapter As New CapaUtil.zTableAdapter()
-            Dim vatTable As New DsIva.IvaDataTable()
-            Dim vatRow As DsIva.IvaRow
+            Dim vatTable As New CapaDatos.DsIva.IvaDataTable()
+            Dim vatRow As CapaDatos.DsIva.IvaRow
             Dim noteDate As Date
             Dim deliveryNote As New PriceUpdater2(True, False)
             Dim numberingNote As New PriceUpdater2(False, False)
@@ -648,7 +648,7 @@ Partial Public Class ImportRoutines
                 Dim files As ObjectModel.ReadOnlyCollection(Of String)
 
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, DsIva.IvaRow)
+                    vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -665,7 +665,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateM)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, DsIva.IvaRow)
+                    vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -682,7 +682,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateE)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, DsIva.IvaRow)
+                    vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -699,7 +699,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateB)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, DsIva.IvaRow)
+                    vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -716,7 +716,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateX)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, DsIva.IvaRow)
+                    vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -733,7 +733,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CStr(vatRateG)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, DsIva.IvaRow)
+                    vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -750,7 +750,7 @@ Partial Public Class ImportRoutines
                 filter = "Iva=" & CapaUtil.zSQL.Numero(vatRateH)
                 vatRow = Nothing
                 For Each row As DataRow In vatTable.Select(filter)
-                    vatRow = CType(row, DsIva.IvaRow)
+                    vatRow = CType(row, CapaDatos.DsIva.IvaRow)
                     Exit For
                 Next
                 If vatRow IsNot Nothing Then
@@ -816,7 +816,7 @@ Partial Public Class ImportRoutines
                                     End If
                                     ' Zero means no number could be taken for the series, and the
                                     ' file gets no note.
-                                    noteNumber = numberingNote.yab(series, "")
+                                    noteNumber = numberingNote.SiguienteNumero(series, "")
                                     If noteNumber = 0 Then
                                         If writeReport Then
                                             report &= String.Format("IMPOSIBLE CREAR EL ALBARÁN DE COMPRA {0}: NO ES POSIBLE PUES O SE HA LLEGADO AL LÍMITE O SE SOBREESCRIBIRÍAN ALBARANES >>> {1}", fileName, line) & vbCrLf
@@ -827,13 +827,13 @@ Partial Public Class ImportRoutines
                                     ' Nuevo builds the note in memory only. Nothing is stored
                                     ' until Grabar after the loop.
                                     deliveryNote.Nuevo(New Object() {series, noteNumber})
-                                    deliveryNote.xwr.Cod_Proveedor = defaultSupplier
-                                    deliveryNote.xwr.Fecha_Albaran = noteDate
-                                    deliveryNote.xwr.Fecha_Entrega = noteDate
-                                    deliveryNote.xwr.Cod_Alba_Proveedor = ""
-                                    deliveryNote.xwr.Cod_Almacen = defaultWarehouse
-                                    deliveryNote.xwr.Tipo_Albaran = 1
-                                    deliveryNote.xwr.IVA_Exento = False
+                                    deliveryNote.Cabecera.Cod_Proveedor = defaultSupplier
+                                    deliveryNote.Cabecera.Fecha_Albaran = noteDate
+                                    deliveryNote.Cabecera.Fecha_Entrega = noteDate
+                                    deliveryNote.Cabecera.Cod_Alba_Proveedor = ""
+                                    deliveryNote.Cabecera.Cod_Almacen = defaultWarehouse
+                                    deliveryNote.Cabecera.Tipo_Albaran = 1
+                                    deliveryNote.Cabecera.IVA_Exento = False
                                     deliveryNote.RellenaNulosCabecera()
                                     validationErrors = deliveryNote.ListaErroresValidacion()
                                     If validationErrors <> "" Then
@@ -878,7 +878,7 @@ Partial Public Class ImportRoutines
                                     Continue For
                                 End If
                                 ' Only inventory articles can be received on a note.
-                                If Not article.yby.Es_Inventariable Then
+                                If Not article.Article.Es_Inventariable Then
                                     If writeReport Then
                                         report &= String.Format("EL ARTÍCULO {0} NO ES INVENTARIABLE >>> {1}", articleCode, line) & vbCrLf
                                     End If
@@ -886,7 +886,7 @@ Partial Public Class ImportRoutines
                                 End If
                                 ' The line description comes from the article in the database, not
                                 ' from the file.
-                                description = article.yby.Descripcion
+                                description = article.Article.Descripcion
                                 ' Field 8 holds the units and field 15 the unit price.
                                 If Not CapaUtil.zDecimales.TryParseRenverel(fields(8), quantity) Then
                                     If writeReport Then
@@ -935,7 +935,7 @@ Partial Public Class ImportRoutines
                                 End Select
                                 noteLine = CType(deliveryNote.Lin(1).NewRow(), CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_LineasRow)
                                 noteLine.Serie_Albaran = series
-                                noteLine.Codigo = deliveryNote.xwr.Codigo
+                                noteLine.Codigo = deliveryNote.Cabecera.Codigo
                                 lineNumber += 1
                                 noteLine.Linea = Convert.ToInt32(lineNumber)
                                 noteLine.Cod_Articulo = articleCode

@@ -850,7 +850,7 @@ Partial Public Class Order2
       Dim hayCambios As Boolean
       Dim sumaSuplementos, sumaSupSinInvita As Decimal
 
-      If linea IsNot Nothing AndAlso mnt(linea, nivelPrecio, calculador.Result.rsk) Then
+      If linea IsNot Nothing AndAlso mnt(linea, nivelPrecio, calculador.Result.RoundedPrice1) Then
 
          ' Prices are looked up as of the time the line was entered.
          calculador.ValidTo = linea.Hora
@@ -909,9 +909,9 @@ Partial Public Class Order2
          ' rounded and stored.
          If linea.Tipo_Desglose = 2 Then ' Fastfood
 
-            Dim totales As New OrderTotals(Nothing, Me, linea, tasas, tarifa, calculador.Result.rsh, CInt(AppState.GeneralParams.Tipo_Precio_Desglose_Almacen), calculador.Result.rsi, calculador.Result.rsj, calculador.Result.rsp, calculador.Result.rsa)
+            Dim totales As New OrderTotals(Nothing, Me, linea, tasas, tarifa, calculador.Result.ArticleId, CInt(AppState.GeneralParams.Tipo_Precio_Desglose_Almacen), calculador.Result.ProfileId, calculador.Result.TariffCode, calculador.Result.Flag1, calculador.Result.Price1)
 
-            totales.qwp(calculador.Result.rsh, calculador.Result.rsi, calculador.Result.rsj, precio, precioTeorico, precioTeorBase, precioTeorAux, precioSinInvita)
+            totales.qwp(calculador.Result.ArticleId, calculador.Result.ProfileId, calculador.Result.TariffCode, precio, precioTeorico, precioTeorBase, precioTeorAux, precioSinInvita)
 
             If Not linea.Invitacion Then
                precio = zDecimales.FPrecio(precio)
@@ -931,23 +931,23 @@ Partial Public Class Order2
             ' From 2 up, the current price is kept and the calculated one is stored only as the
             ' price without offer.
             If linea.Tipo_Articulo_Oferta_Tda < 2 Then  'Oferta PromoUn o PromoVolu
-               precio = calculador.Result.rsk
+               precio = calculador.Result.RoundedPrice1
                precioSinOferta = precio
             Else
                precio = linea.Precio
-               precioSinOferta = calculador.Result.rsk
+               precioSinOferta = calculador.Result.RoundedPrice1
             End If
 
-            precioTeorico = calculador.Result.rsl
-            precioSinInvita = calculador.Result.rso
-            precioTeorBase = calculador.Result.rsm
-            precioTeorAux = calculador.Result.rsn
+            precioTeorico = calculador.Result.RoundedPrice2
+            precioSinInvita = calculador.Result.RoundedPrice3
+            precioTeorBase = calculador.Result.RoundedDiscount1
+            precioTeorAux = calculador.Result.RoundedDiscount2
 
          End If
 
          ' Compared before the line is overwritten below. If this moved under the assignments, it
          ' would always be False.
-         hayCambios = precio <> linea.Precio OrElse calculador.Result.rsf <> linea.Dto1_Pct
+         hayCambios = precio <> linea.Precio OrElse calculador.Result.Price4 <> linea.Dto1_Pct
 
          linea.Precio = precio
          linea.Precio_Teorico_Venta = precioTeorico
@@ -971,9 +971,9 @@ Partial Public Class Order2
 
          linea.Tipo_Vip = calculador.LineNumber
 
-         linea.Rebajas = calculador.Result.rst
+         linea.Rebajas = calculador.Result.IsExempt
 
-         linea.Dto1_Pct = calculador.Result.rsf
+         linea.Dto1_Pct = calculador.Result.Price4
 
          ' Dto1_De_Pct is only ever set here, never cleared. A line that had a percentage discount
          ' keeps the flag when the new percentage is 0.
@@ -981,16 +981,16 @@ Partial Public Class Order2
             linea.Dto1_De_Pct = True
          End If
 
-         linea.Dto1_Pct_Sin_Invita = calculador.Result.rsg
+         linea.Dto1_Pct_Sin_Invita = calculador.Result.Price5
 
          If linea.Tipo_Desglose = 1 Then
-            MenuLineEditor.rba(Me, linea, calculador.Result.rsh)
+            MenuLineEditor.rba(Me, linea, calculador.Result.ArticleId)
          End If
 
          ' This price is set after hayCambios was computed. A change in the treatment price alone
          ' therefore does not trigger mlu at the end.
          If linea.Tipo_Desglose = 5 Then
-            linea.Precio = TreatmentCalculator.qpq(Me, linea, calculador.Result.rsh)
+            linea.Precio = TreatmentCalculator.qpq(Me, linea, calculador.Result.ArticleId)
          End If
 
          ' Only supplements with Suplemento_De_Menu False are repriced; menu supplements keep
@@ -1017,9 +1017,9 @@ Partial Public Class Order2
 
             ' Supplements take the calculated price directly; no offer or fastfood handling
             ' applies to them.
-            supLinea.Precio = calculador.Result.rsk
-            supLinea.Precio_Teorico_Venta = calculador.Result.rsl
-            supLinea.Precio_Sin_Invita = calculador.Result.rso
+            supLinea.Precio = calculador.Result.RoundedPrice1
+            supLinea.Precio_Teorico_Venta = calculador.Result.RoundedPrice2
+            supLinea.Precio_Sin_Invita = calculador.Result.RoundedPrice3
 
             supLinea.Personal = linea.Personal
             supLinea.Regalo = linea.Regalo
@@ -2312,14 +2312,14 @@ Partial Public Class Order2
                      calcPerfil.CalculatePrices()
                      ' Net price after the first discount, used only for the comparison. Example:
                      ' 10.00 with 10% gives 9.00.
-                     precioPerfil = calcPerfil.Result.rsk * (1 - calcPerfil.Result.rsf / 100)
+                     precioPerfil = calcPerfil.Result.RoundedPrice1 * (1 - calcPerfil.Result.Price4 / 100)
 
                      calcTarifa.ProfileArticleRow = tasas.rho(linea.PLU, tarifa)
                      calcTarifa.ArticleRow = tasas.rhn(linea.PLU)
                      calcTarifa.TemporaryPriceRow = tasas.roi(linea.PLU)
                      calcTarifa.TaxCode = tasas.roq(calcTarifa.ProfileArticleRow, calcTarifa.ArticleRow)
                      calcTarifa.CalculatePrices()
-                     precioTarifa = calcTarifa.Result.rsk * (1 - calcTarifa.Result.rsf / 100)
+                     precioTarifa = calcTarifa.Result.RoundedPrice1 * (1 - calcTarifa.Result.Price4 / 100)
 
                      ' contexto gets the same profile rows that were just compared, so mnq works
                      ' from the same article data.

@@ -688,7 +688,7 @@ Partial Public Class OrderEntry
                         calculator.CalculatePrices()
                         ' A negative price result is refused with the same message as a negative
                         ' base price.
-                        If calculator.Result.rsk < 0D Then
+                        If calculator.Result.RoundedPrice1 < 0D Then
                             MessageBoxError(Traducs.Traducs.Traduc(4484), False, False)
                             Return
                         End If

@@ -325,7 +325,7 @@ Partial Public Class OrderEntry
                 ' Built after the loop, so the order passed in already holds every copied
                 ' fast-food row for this line.
                 With InfoItemPedidoHandy
-                    Dim Cambiar As New OrderTotals(Me.HandyManager, Me.CurrentOrder, Linea, _configuration, Me.nrb(), .Result.rsh, _configuration.TerminalCode, .Result.rsi, .Result.rsj, .Result.rsp, .Result.rsa)
+                    Dim Cambiar As New OrderTotals(Me.HandyManager, Me.CurrentOrder, Linea, _configuration, Me.nrb(), .Result.ArticleId, _configuration.TerminalCode, .Result.ProfileId, .Result.TariffCode, .Result.Flag1, .Result.Price1)
                     Cambiar.qvg()
                 End With
             End If
@@ -373,7 +373,7 @@ Partial Public Class OrderEntry
                         ' Re-priced from the price source chosen by the calculator. Total = units
                         ' × price through FPrecioParaTotal, e.g. 2 × 1.25 = 2.50 before that
                         ' rounding.
-                        Linea_Pack_Dto.Precio = _configuration.rhq(InfoItemPedidoHandy.Result.rsh, Linea_Pack_Dto.PLU, Me.nrb())
+                        Linea_Pack_Dto.Precio = _configuration.rhq(InfoItemPedidoHandy.Result.ArticleId, Linea_Pack_Dto.PLU, Me.nrb())
                         Linea_Pack_Dto.Suplemento = 0
                         Linea_Pack_Dto.Total_Linea = CapaUtil.zDecimales.FPrecioParaTotal(Pack_Linea_Doc.Unidades * Linea_Pack_Dto.Precio)
                     End If

@@ -748,8 +748,8 @@ Partial Public Class OrderEntry
                         ' Net price is the first result value reduced by the second as a
                         ' percentage. For example, 10.00 with 15 gives 10.00 × 0.85 = 8.50. All
                         ' three candidates must be compared on this same basis.
-                        Dim nPrecioInicio As Decimal = CandidatoInicio2.Result.rsk * (1 - (CandidatoInicio2.Result.rsf / 100))
-                        Dim nPrecioInicioPedido As Decimal = CandidatoInicioPedido.Result.rsk * (1 - (CandidatoInicioPedido.Result.rsf / 100))
+                        Dim nPrecioInicio As Decimal = CandidatoInicio2.Result.RoundedPrice1 * (1 - (CandidatoInicio2.Result.Price4 / 100))
+                        Dim nPrecioInicioPedido As Decimal = CandidatoInicioPedido.Result.RoundedPrice1 * (1 - (CandidatoInicioPedido.Result.Price4 / 100))
                         Dim nPrecioSincro As Decimal = CandidatoSincroFin._discountDetails.qsj * (1 - (CandidatoSincroFin._discountDetails.qsm / 100))
 
                         Dim nPrecioMin As Decimal = zRutinas.Min(nPrecioInicio, nPrecioInicioPedido, nPrecioSincro)

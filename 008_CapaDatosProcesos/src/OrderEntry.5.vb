@@ -306,8 +306,8 @@ Partial Public Class OrderEntry
 								Dim linePrice As Decimal
 								Dim lineDiscount As Decimal
 								If calculator IsNot Nothing Then
-									linePrice = calculator.Result.rsk
-									lineDiscount = calculator.Result.rsf
+									linePrice = calculator.Result.RoundedPrice1
+									lineDiscount = calculator.Result.Price4
 								Else
 									useContext = True
 									linePrice = lineContext._discountDetails.qsj
@@ -342,9 +342,9 @@ Partial Public Class OrderEntry
 									If Not _configuration.TerminalSettings.Con_Dto_Linea AndAlso lineDiscount <> Decimal.Zero Then
 										Dim message As String
 										If (Not useContext) Then
-											If calculator.Result.rst = True Then
+											If calculator.Result.IsExempt = True Then
 												message = Traducs.Traducs.Traduc(9141)
-											ElseIf calculator.Result.rsr Then
+											ElseIf calculator.Result.IsActive Then
 												message = Traducs.Traducs.Traduc(9142)
 											Else
 												message = Traducs.Traducs.Traduc(17364)

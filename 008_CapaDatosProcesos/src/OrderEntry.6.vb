@@ -383,8 +383,8 @@ Partial Public Class OrderEntry
       printLevel = SplitSource.CashTotal
       groupingType = SplitSource.CardTotal
       auxPrinters = SplitSource.bcut
-      baseComboTheoreticalPrice = priceCalculator.Result.rsc
-      auxComboTheoreticalPrice = priceCalculator.Result.rsd
+      baseComboTheoreticalPrice = priceCalculator.Result.Discount1
+      auxComboTheoreticalPrice = priceCalculator.Result.Discount2
       baseComboAverageCost = zDecimales.FPrecioAlmacen(SplitSource.VoucherTotal)
       auxComboAverageCost = zDecimales.FPrecioAlmacen(SplitSource.TaxTotal)
       averageCost = zDecimales.FPrecioAlmacen((baseComboAverageCost + auxComboAverageCost) / 2D)
@@ -428,8 +428,8 @@ Partial Public Class OrderEntry
       printLevel = MergeSource.SummaryCash
       groupingType = MergeSource.SummaryCard
       auxPrinters = MergeSource.bcwb
-      baseComboTheoreticalPrice = priceCalculator.Result.rsc
-      auxComboTheoreticalPrice = priceCalculator.Result.rsd
+      baseComboTheoreticalPrice = priceCalculator.Result.Discount1
+      auxComboTheoreticalPrice = priceCalculator.Result.Discount2
       baseComboAverageCost = zDecimales.FPrecioAlmacen(MergeSource.SummaryVoucher)
       auxComboAverageCost = zDecimales.FPrecioAlmacen(MergeSource.SummaryTax)
       averageCost = zDecimales.FPrecioAlmacen((baseComboAverageCost + auxComboAverageCost) / 2D)
@@ -536,7 +536,7 @@ Partial Public Class OrderEntry
       End If
 
       ' newPrice is never initialised here, so it is 0 unless the handler sets it.
-      _priceChange?.Invoke(description, priceCalculator.Result.rsk, newPrice, priceCancelled)
+      _priceChange?.Invoke(description, priceCalculator.Result.RoundedPrice1, newPrice, priceCancelled)
 
       ' An accepted price marks the line as manually priced, through IsHalfPrice, which becomes
       ' Precio_Manual. When not eat-in, the entered price sets rsa/rsk, and rsk becomes
@@ -546,11 +546,11 @@ Partial Public Class OrderEntry
         priceCalculator.IsHalfPrice = True
 
         If Not priceCalculator.IsEatIn Then
-          priceCalculator.Result.rsa = newPrice
-          priceCalculator.Result.rsk = zDecimales.FPrecio(priceCalculator.Result.rsa)
+          priceCalculator.Result.Price1 = newPrice
+          priceCalculator.Result.RoundedPrice1 = zDecimales.FPrecio(priceCalculator.Result.Price1)
         Else
-          priceCalculator.Result.rse = newPrice
-          priceCalculator.Result.rso = zDecimales.FPrecio(priceCalculator.Result.rse)
+          priceCalculator.Result.Price3 = newPrice
+          priceCalculator.Result.RoundedPrice3 = zDecimales.FPrecio(priceCalculator.Result.Price3)
         End If
       End If
     End If
@@ -567,7 +567,7 @@ Partial Public Class OrderEntry
 
     If Not skipPrompts AndAlso Not approximateWeight Then
       ' A False result from the scale cancels the line before any stock check.
-      If Not ScaleLock.VenderPLU(CashDesk.Codigo, isWeight, displayDescription, priceCalculator.Result.rsa, requestWeight,
+      If Not ScaleLock.VenderPLU(CashDesk.Codigo, isWeight, displayDescription, priceCalculator.Result.Price1, requestWeight,
                                  units, tare, isPresetTare, weighedAmount, scaleFlag, _isWeighing, AppConfig.eoy.atim) Then
         Return Nothing
       End If
@@ -576,14 +576,14 @@ Partial Public Class OrderEntry
       ' line.
       weighingId = ScaleLock.IdentificadorPesaje()
 
-      If Not oce(isWeight, description, displayDescription, zDecimales.FUds(units), priceCalculator.Result.rsk,
-                 zDecimales.FPorcentaje(priceCalculator.Result.rsf), priceCalculator.IsEatIn, priceCalculator.IsMixed) Then
+      If Not oce(isWeight, description, displayDescription, zDecimales.FUds(units), priceCalculator.Result.RoundedPrice1,
+                 zDecimales.FPorcentaje(priceCalculator.Result.Price4), priceCalculator.IsEatIn, priceCalculator.IsMixed) Then
         Return Nothing
       End If
 
       ' The journal amount is units × rsa: 0.750 × 12.00 = 9.00.
       If _isWeighing Then
-        TicketPrinter.agzx(displayDescription, units, priceCalculator.Result.rsa, units * priceCalculator.Result.rsa, isWeight)
+        TicketPrinter.agzx(displayDescription, units, priceCalculator.Result.Price1, units * priceCalculator.Result.Price1, isWeight)
       End If
     End If
 
@@ -645,11 +645,11 @@ Partial Public Class OrderEntry
     line.PLU = plu
     line.Descripcion = description
     line.Unidades = zDecimales.FUds(units)
-    line.Precio = priceCalculator.Result.rsk
+    line.Precio = priceCalculator.Result.RoundedPrice1
     line.Suplemento = 0D
     line.Total_Sin_Dto_Linea = 0D
-    line.Dto1_Pct = priceCalculator.Result.rsf
-    line.Dto1_De_Pct = priceCalculator.Result.rsf > 0D
+    line.Dto1_Pct = priceCalculator.Result.Price4
+    line.Dto1_De_Pct = priceCalculator.Result.Price4 > 0D
     line.Dto2_Pct = 0D
     line.Dto1_Importe = 0D
     line.Dto2_Importe = 0D
@@ -689,7 +689,7 @@ Partial Public Class OrderEntry
     line.Linea_Apertura_Auto = False
     line.Personal = priceCalculator.IsPromotion
     line.Regalo = priceCalculator.IsMixed
-    line.Hora_Feliz = priceCalculator.Result.rsq
+    line.Hora_Feliz = priceCalculator.Result.Flag2
     line.Precio_Manual = priceCalculator.IsHalfPrice
     line.Dto1_Manual = False
     line.Dos_Por_Uno = False
@@ -698,10 +698,10 @@ Partial Public Class OrderEntry
     line.Descripcion_Modificada = descriptionModified
     line.Confir_Peso_Importe = warnPriceWeightChange
     line.No_Avisar_Si_Precio_O_Unid_Cero = noWarnIfZero
-    line.Precio_Teorico_Venta = priceCalculator.Result.rsl
-    line.Precio_Sin_Invita = priceCalculator.Result.rso
+    line.Precio_Teorico_Venta = priceCalculator.Result.RoundedPrice2
+    line.Precio_Sin_Invita = priceCalculator.Result.RoundedPrice3
     line.Suplemento_Sin_Invita = 0D
-    line.Dto1_Pct_Sin_Invita = priceCalculator.Result.rsg
+    line.Dto1_Pct_Sin_Invita = priceCalculator.Result.Price5
     line.Dto1_Importe_Sin_Invita = 0D
     ' Costs are scaled to the portion sold: a last cost of 3.00 with quantity 0.5 stores 1.50.
     line.UPC = zDecimales.FPrecioAlmacen(lastCost * proportionQuantity)
@@ -776,7 +776,7 @@ Partial Public Class OrderEntry
     ' A store offer of type 1 marks the line as offer type 2 and prefixes all four descriptions.
     ' The prefix is added only if Descripcion does not already start with it, compared ordinally
     ' and case-sensitively. Truncating to 40 after prefixing cuts the end of the text.
-    If priceCalculator.Result.rsr AndAlso storeOfferType = 1D Then
+    If priceCalculator.Result.IsActive AndAlso storeOfferType = 1D Then
       line.Tipo_Articulo_Oferta_Tda = 2D
 
       If offerTextPrefix.Trim() <> "" AndAlso Not line.Descripcion.StartsWith(offerTextPrefix.Trim(), StringComparison.Ordinal) Then
@@ -847,7 +847,7 @@ Partial Public Class OrderEntry
     line.TyCD3 = sizeColor.NumD3
     line.TyCNombre_D3 = sizeColor.NombreD3
     line.TyCDescripcion_D3 = sizeColor.DescripcionD3
-    line.Rebajas = priceCalculator.Result.rst
+    line.Rebajas = priceCalculator.Result.IsExempt
     line.Temporada = article.Temporada
     line.Temporada_Activa = _configuration.DiscountTermsText
     line.Obligatoriedad_Menu = True

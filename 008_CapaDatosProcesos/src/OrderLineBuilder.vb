@@ -408,18 +408,18 @@ Partial Public Class OrderLineBuilder
         ' marks the line as manual price through IsHalfPrice.
         If ConfimPrecio Then
             Dim NoAceptado As Boolean = True
-            RaiseEvent PriceCheckRequested(DescArt, CuerpoSub.Result.rsk, PrecioSugerido, NoAceptado)
+            RaiseEvent PriceCheckRequested(DescArt, CuerpoSub.Result.RoundedPrice1, PrecioSugerido, NoAceptado)
             If Not NoAceptado Then
                 CuerpoSub.IsHalfPrice = True
                 ' For a normal line the typed price becomes the charged price (rsk). For an
                 ' invitation line (IsEatIn) it becomes the price without invitation (rso) instead,
                 ' and rsk is left unchanged.
                 If Not CuerpoSub.IsEatIn Then
-                    CuerpoSub.Result.rsa = PrecioSugerido
-                    CuerpoSub.Result.rsk = CapaUtil.zDecimales.FPrecio(CuerpoSub.Result.rsa)
+                    CuerpoSub.Result.Price1 = PrecioSugerido
+                    CuerpoSub.Result.RoundedPrice1 = CapaUtil.zDecimales.FPrecio(CuerpoSub.Result.Price1)
                 Else
-                    CuerpoSub.Result.rse = PrecioSugerido
-                    CuerpoSub.Result.rso = CapaUtil.zDecimales.FPrecio(CuerpoSub.Result.rse)
+                    CuerpoSub.Result.Price3 = PrecioSugerido
+                    CuerpoSub.Result.RoundedPrice3 = CapaUtil.zDecimales.FPrecio(CuerpoSub.Result.Price3)
                 End If
             End If
         End If
@@ -438,11 +438,11 @@ Partial Public Class OrderLineBuilder
             .PLU = PLUArt
             .Descripcion = DescArt
             .Unidades = CapaUtil.zDecimales.FUds(decmCantidadAAplicar)
-            .Precio = CuerpoSub.Result.rsk
+            .Precio = CuerpoSub.Result.RoundedPrice1
             .Suplemento = 0
             .Total_Sin_Dto_Linea = 0
-            .Dto1_Pct = CuerpoSub.Result.rsf
-            .Dto1_De_Pct = CuerpoSub.Result.rsf > 0
+            .Dto1_Pct = CuerpoSub.Result.Price4
+            .Dto1_De_Pct = CuerpoSub.Result.Price4 > 0
             .Dto2_Pct = 0
             .Dto1_Importe = 0
             .Dto2_Importe = 0
@@ -467,7 +467,7 @@ Partial Public Class OrderLineBuilder
             .Linea_Apertura_Auto = False
             .Personal = CuerpoSub.IsPromotion
             .Regalo = CuerpoSub.IsMixed
-            .Hora_Feliz = CuerpoSub.Result.rsq
+            .Hora_Feliz = CuerpoSub.Result.Flag2
             .Precio_Manual = CuerpoSub.IsHalfPrice
             .Dto1_Manual = False
             .Dos_Por_Uno = False
@@ -476,10 +476,10 @@ Partial Public Class OrderLineBuilder
             .Descripcion_Modificada = DescripcionModificada
             .Confir_Peso_Importe = AvisarModifPrecioPeso
             .No_Avisar_Si_Precio_O_Unid_Cero = NOAvisarSiPrecioOUItidadCero
-            .Precio_Teorico_Venta = CuerpoSub.Result.rsl
-            .Precio_Sin_Invita = CuerpoSub.Result.rso
+            .Precio_Teorico_Venta = CuerpoSub.Result.RoundedPrice2
+            .Precio_Sin_Invita = CuerpoSub.Result.RoundedPrice3
             .Suplemento_Sin_Invita = 0
-            .Dto1_Pct_Sin_Invita = CuerpoSub.Result.rsg
+            .Dto1_Pct_Sin_Invita = CuerpoSub.Result.Price5
             .Dto1_Importe_Sin_Invita = 0
             ' Costs are scaled by the units each proportion deducts. For example, a PMC of 2.00
             ' with a proportion deducting 0.5 gives 1.00, before FPrecioAlmacen rounding.
@@ -590,7 +590,7 @@ Partial Public Class OrderLineBuilder
             .TyCD3 = 0
             .TyCNombre_D3 = ""
             .TyCDescripcion_D3 = ""
-            .Rebajas = CuerpoSub.Result.rst
+            .Rebajas = CuerpoSub.Result.IsExempt
             .Temporada = ""
             .Temporada_Activa = ""
             .Obligatoriedad_Menu = True

@@ -1304,7 +1304,7 @@ Partial Public Class PackageImporter
                 ' Deletions are applied only for profiles that Leer finds.
                 If vrClzArtPerfBorrComprArti.Leer(vrowConPerfilAsoAbor.Item("Cod_perfil")) = True Then
                     ' On a different database, the profile row is deleted directly and flagged for
-                    ' renumbering below. On the same database, the article goes through ajci and
+                    ' renumbering below. On the same database, the article goes through BorrarArticulo and
                     ' is saved with Grabar.
                     If vmlocalismoUltimaPlataformaCargada = False Then
                         vdataTableAdapterBORRADOPERFIL.Borrar("Articulos_Perfil",
@@ -1313,7 +1313,7 @@ Partial Public Class PackageImporter
                                                                             CStr(vrowConPerfilAsoAbor.Item("Cod_perfil"))))
                         vmtblBorrDelArti = True
                     Else
-                        vrClzArtPerfBorrComprArti.ajci(CDec(vrowConPerfilAsoAbor.Item("Cod_Articulo")))
+                        vrClzArtPerfBorrComprArti.BorrarArticulo(CDec(vrowConPerfilAsoAbor.Item("Cod_Articulo")))
                         vrClzArtPerfBorrComprArti.Grabar(False, True, True, True)
                     End If
                 End If

@@ -46,11 +46,11 @@ Public Class PriceUpdater
                     End If
 
                     ' Every flagged PVP column gets the same temporary price.
-                    If Precios_Temporal.Precio1 Then Art.yby.PVP1 = Precios_Temporal.Precio
-                    If Precios_Temporal.Precio2 Then Art.yby.PVP2 = Precios_Temporal.Precio
-                    If Precios_Temporal.Precio3 Then Art.yby.PVP3 = Precios_Temporal.Precio
-                    If Precios_Temporal.Precio4 Then Art.yby.PVP4 = Precios_Temporal.Precio
-                    If Precios_Temporal.Precio5 Then Art.yby.PVP5 = Precios_Temporal.Precio
+                    If Precios_Temporal.Precio1 Then Art.Article.PVP1 = Precios_Temporal.Precio
+                    If Precios_Temporal.Precio2 Then Art.Article.PVP2 = Precios_Temporal.Precio
+                    If Precios_Temporal.Precio3 Then Art.Article.PVP3 = Precios_Temporal.Precio
+                    If Precios_Temporal.Precio4 Then Art.Article.PVP4 = Precios_Temporal.Precio
+                    If Precios_Temporal.Precio5 Then Art.Article.PVP5 = Precios_Temporal.Precio
 
                     If pActualizarTarifas Then
                         ' Mode 2 touches only the tariffs listed in pTarifas. Mode 3 touches every
@@ -63,7 +63,7 @@ Public Class PriceUpdater
                             Dim qTarifaFacturar As CapaDatos.DsArticulos.Articulos_TarifasFacturRow
                             For j = 0 To pTarifas.GetUpperBound(0)
                                 For Each qTarifaFacturar In Art.Lin(6).Select("Codigo_Tarifa = " & pTarifas(j))
-                                    nIVA = Art.yby.Codigo_IVA_Venta
+                                    nIVA = Art.Article.Codigo_IVA_Venta
 
                                     cka.aiko(nIVA, pIVA, 0)
 
@@ -82,7 +82,7 @@ Public Class PriceUpdater
                             Dim qTarifaFacturar As CapaDatos.DsArticulos.Articulos_TarifasFacturRow
 
                             For Each qTarifaFacturar In Art.Lin(6).Select
-                                nIVA = Art.yby.Codigo_IVA_Venta
+                                nIVA = Art.Article.Codigo_IVA_Venta
 
                                 cka.aiko(nIVA, pIVA, 0)
 

@@ -479,7 +479,7 @@ Partial Public Class ProfileArticleService
         Next
 
         'Actualizar datos en DB
-        Dim tablaPerfiles As String = Me.clsTab.lTablas(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_Perfil)
+        Dim tablaPerfiles As String = Me.clsTab.NombreTabla(LantaZa.WebLink_Enums.WebLinkTableType.Articulos_Perfil)
         ' Only the profile code is passed as a parameter. The article codes are written into the
         ' IN list as the decimal text of each Long. Example: valid codes 12 and 345 give "Perfil =
         ' @CodigoPerfil AND Cod_Articulo IN (12,345)". A code entered twice appears twice in the

@@ -18,12 +18,51 @@ Partial Public Class ProfileLineValidator
     ''' </summary>
     Public nDptoPerfil As Decimal
 
-    Public Sub New()
+    ''' <summary>
+    ''' pLineas links the three line tables to the profile header.
+    ''' </summary>
+    Public Sub New(ByVal pLineas As Boolean)
         MyBase.New(0)
         EnlaceCabecera(New DsPerfilesArticulos.Perfiles_TerminalDataTable)
-        EnlaceLineas(1, New DsPerfilesArticulos.Departamentos_PerfilesDataTable)
-        EnlaceLineas(2, New DsPerfilesArticulos.Articulos_PerfilDataTable)
-        EnlaceLineas(3, New DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable)
+        If pLineas Then
+            EnlaceLineas(1, New DsPerfilesArticulos.Departamentos_PerfilesDataTable)
+            EnlaceLineas(2, New DsPerfilesArticulos.Articulos_PerfilDataTable)
+            EnlaceLineas(3, New DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Brings the profile's line for the article up to date with the article's sale settings. With
+    ''' pNuevo a profile that lacks the article gets a new line for it, placed last.
+    ''' </summary>
+    Public Sub CopiarDatosArticulo(ByVal pArticulo As DsArticulos.ArticulosRow, Optional ByVal pNuevo As Boolean = False)
+        Dim fLinea As DsPerfilesArticulos.Articulos_PerfilRow = Nothing
+        Dim fMaxLinea As Decimal = 0
+        Dim fMaxPosicion As Decimal = 0
+        For Each fFila As DsPerfilesArticulos.Articulos_PerfilRow In Lin(2).Select()
+            If fFila.Cod_Articulo = pArticulo.Codigo Then fLinea = fFila
+            If fFila.Linea > fMaxLinea Then fMaxLinea = fFila.Linea
+            If Not fFila.IsNull("Posicion_Pantalla") AndAlso fFila.Posicion_Pantalla > fMaxPosicion Then fMaxPosicion = fFila.Posicion_Pantalla
+        Next
+        If fLinea Is Nothing Then
+            If Not pNuevo Then Exit Sub
+            fLinea = CType(Lin(2).NewRow(), DsPerfilesArticulos.Articulos_PerfilRow)
+            fLinea.Perfil = Perfiles_Perfiles.Codigo
+            fLinea.Linea = fMaxLinea + 1
+            fLinea.Posicion_Pantalla = fMaxPosicion + 1
+            fLinea.Cod_Articulo = pArticulo.Codigo
+            Lin(2).Rows.Add(fLinea)
+        End If
+        ActuaArticuloPerfil(fLinea, pArticulo)
+    End Sub
+
+    ''' <summary>
+    ''' Takes the article's lines out of the profile.
+    ''' </summary>
+    Public Sub BorrarArticulo(ByVal pCodigo As Decimal)
+        For Each fFila As DsPerfilesArticulos.Articulos_PerfilRow In Lin(2).Select()
+            If fFila.Cod_Articulo = pCodigo Then fFila.Delete()
+        Next
     End Sub
 
     Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)

@@ -239,9 +239,9 @@ Partial Public Class ImportRunner
                             ' PrecioConIVA selects field 4, the VAT-inclusive price. Otherwise
                             ' field 3 is used.
                             If vPreuAmbIVA = False Then
-                                vPreu = CDecBdp(vComponents(3), 0)
+                                vPreu = zDecimales.CDecRenverel(vComponents(3), 0)
                             Else
-                                vPreu = CDecBdp(vComponents(4), 0)
+                                vPreu = zDecimales.CDecRenverel(vComponents(4), 0)
                             End If
                             ' Afegim el preu al sistema.
                             If vDicPreus.ContainsKey(vCodiArticle) = True Then
@@ -793,7 +793,7 @@ Partial Public Class ImportRunner
                     Select Case vComponents(0)
                         Case "CAB"
                             If vComponents.GetUpperBound(0) >= vIndexMinCab Then
-                                If IsValidDate(vComponents(2)) = False Then
+                                If ArticleImporter2.EsFechaValida(vComponents(2)) = False Then
                                     vObsolete = True
                                     If vRapport Then
                                         vErrores &= String.Format("LA FECHA DEL ALBARÁN DE COMPRA: {0} ES INCORRECTA >>> {1}", vComponents(2), vCvsBufer) & vbCrLf
@@ -802,7 +802,7 @@ Partial Public Class ImportRunner
                                     ' nothing is saved, but the file is still renamed.
                                     Exit For
                                 End If
-                                Dim vFechaBuff As Date = ParseDate(vComponents(2))
+                                Dim vFechaBuff As Date = ArticleImporter2.ConvertirFecha(vComponents(2))
                                 ' De moment, no trataré els albaranes de rectificación
                                 If vComponents(4) <> "D" Then
                                     vObsolete = True
@@ -938,7 +938,7 @@ Partial Public Class ImportRunner
                                 vLin.Linea = CInt(vItemAutoinc)
                                 vLin.Cod_Articulo = vCodigoArticulo
                                 vLin.Descripcion_Articulo = vDesArt
-                                vLin.Uds = FUdsAlmacen(vUnidades)
+                                vLin.Uds = zDecimales.FUdsAlmacen(vUnidades)
                                 vLin.Precio = vPreu
                                 vLin.Dto = 0
                                 vLin.Cod_IVA = vCodIvaCalculado

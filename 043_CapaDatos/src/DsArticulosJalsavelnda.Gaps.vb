@@ -1806,6 +1806,12 @@ Partial Public Class DsArticulosJalsavelnda
     Partial Public Class VistaJalsavelndaGruposComentarioDataTable
         Inherits Global.System.Data.TypedTableBase(Of VistaJalsavelndaGruposComentarioRow)
 
+        Private columnPerfilComentarios As Global.System.Data.DataColumn
+
+        Private columnCodigo_Grupo As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "VistaJalsavelndaGruposComentario"
@@ -1829,6 +1835,24 @@ Partial Public Class DsArticulosJalsavelnda
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property PerfilComentariosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPerfilComentarios
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_GrupoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Grupo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1866,9 +1890,18 @@ Partial Public Class DsArticulosJalsavelnda
         End Function
 
         Friend Sub InitVars()
+            Me.columnPerfilComentarios = MyBase.Columns("PerfilComentarios")
+            Me.columnCodigo_Grupo = MyBase.Columns("Codigo_Grupo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
         End Sub
 
         Private Sub InitClass()
+            Me.columnPerfilComentarios = New Global.System.Data.DataColumn("PerfilComentarios", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPerfilComentarios)
+            Me.columnCodigo_Grupo = New Global.System.Data.DataColumn("Codigo_Grupo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Grupo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
         End Sub
 
         Public Function NewVistaJalsavelndaGruposComentarioRow() As VistaJalsavelndaGruposComentarioRow
@@ -1917,6 +1950,45 @@ Partial Public Class DsArticulosJalsavelnda
             MyBase.New(rb)
             Me.tableVistaJalsavelndaGruposComentario = CType(Me.Table,VistaJalsavelndaGruposComentarioDataTable)
         End Sub
+
+        Public Property PerfilComentarios() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaGruposComentario.PerfilComentariosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PerfilComentarios' in table 'VistaJalsavelndaGruposComentario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaGruposComentario.PerfilComentariosColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo_Grupo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaGruposComentario.Codigo_GrupoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Grupo' in table 'VistaJalsavelndaGruposComentario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaGruposComentario.Codigo_GrupoColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaGruposComentario.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'VistaJalsavelndaGruposComentario' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaGruposComentario.DescripcionColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class VistaJalsavelndaGruposComentarioRowChangeEvent
@@ -2090,6 +2162,16 @@ Partial Public Class DsArticulosJalsavelnda
     Partial Public Class VistaJalsavelndaAlergenosDataTable
         Inherits Global.System.Data.TypedTableBase(Of VistaJalsavelndaAlergenosRow)
 
+        Private columnCod_Articulo As Global.System.Data.DataColumn
+
+        Private columnCod_Alergia As Global.System.Data.DataColumn
+
+        Private columnCodigo_Idioma As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnRuta_Icono As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "VistaJalsavelndaAlergenos"
@@ -2113,6 +2195,36 @@ Partial Public Class DsArticulosJalsavelnda
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property Cod_ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCod_Articulo
+            End Get
+        End Property
+
+        Public ReadOnly Property Cod_AlergiaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCod_Alergia
+            End Get
+        End Property
+
+        Public ReadOnly Property Codigo_IdiomaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo_Idioma
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property Ruta_IconoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRuta_Icono
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2150,9 +2262,24 @@ Partial Public Class DsArticulosJalsavelnda
         End Function
 
         Friend Sub InitVars()
+            Me.columnCod_Articulo = MyBase.Columns("Cod_Articulo")
+            Me.columnCod_Alergia = MyBase.Columns("Cod_Alergia")
+            Me.columnCodigo_Idioma = MyBase.Columns("Codigo_Idioma")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnRuta_Icono = MyBase.Columns("Ruta_Icono")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCod_Articulo = New Global.System.Data.DataColumn("Cod_Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Articulo)
+            Me.columnCod_Alergia = New Global.System.Data.DataColumn("Cod_Alergia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Alergia)
+            Me.columnCodigo_Idioma = New Global.System.Data.DataColumn("Codigo_Idioma", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo_Idioma)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnRuta_Icono = New Global.System.Data.DataColumn("Ruta_Icono", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRuta_Icono)
         End Sub
 
         Public Function NewVistaJalsavelndaAlergenosRow() As VistaJalsavelndaAlergenosRow
@@ -2201,6 +2328,71 @@ Partial Public Class DsArticulosJalsavelnda
             MyBase.New(rb)
             Me.tableVistaJalsavelndaAlergenos = CType(Me.Table,VistaJalsavelndaAlergenosDataTable)
         End Sub
+
+        Public Property Cod_Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaAlergenos.Cod_ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Articulo' in table 'VistaJalsavelndaAlergenos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaAlergenos.Cod_ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Cod_Alergia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaAlergenos.Cod_AlergiaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Alergia' in table 'VistaJalsavelndaAlergenos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaAlergenos.Cod_AlergiaColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo_Idioma() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaAlergenos.Codigo_IdiomaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo_Idioma' in table 'VistaJalsavelndaAlergenos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaAlergenos.Codigo_IdiomaColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaAlergenos.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'VistaJalsavelndaAlergenos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaAlergenos.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Ruta_Icono() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaAlergenos.Ruta_IconoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ruta_Icono' in table 'VistaJalsavelndaAlergenos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaAlergenos.Ruta_IconoColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class VistaJalsavelndaAlergenosRowChangeEvent
@@ -2232,6 +2424,16 @@ Partial Public Class DsArticulosJalsavelnda
     Partial Public Class VistaJalsavelndaDepAsociadosPerfilDataTable
         Inherits Global.System.Data.TypedTableBase(Of VistaJalsavelndaDepAsociadosPerfilRow)
 
+        Private columnPerfil As Global.System.Data.DataColumn
+
+        Private columnDepartamento As Global.System.Data.DataColumn
+
+        Private columnSubDepartamento As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnRuta_Grafico As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "VistaJalsavelndaDepAsociadosPerfil"
@@ -2255,6 +2457,36 @@ Partial Public Class DsArticulosJalsavelnda
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property PerfilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPerfil
+            End Get
+        End Property
+
+        Public ReadOnly Property DepartamentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDepartamento
+            End Get
+        End Property
+
+        Public ReadOnly Property SubDepartamentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubDepartamento
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property Ruta_GraficoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRuta_Grafico
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2292,9 +2524,24 @@ Partial Public Class DsArticulosJalsavelnda
         End Function
 
         Friend Sub InitVars()
+            Me.columnPerfil = MyBase.Columns("Perfil")
+            Me.columnDepartamento = MyBase.Columns("Departamento")
+            Me.columnSubDepartamento = MyBase.Columns("SubDepartamento")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnRuta_Grafico = MyBase.Columns("Ruta_Grafico")
         End Sub
 
         Private Sub InitClass()
+            Me.columnPerfil = New Global.System.Data.DataColumn("Perfil", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPerfil)
+            Me.columnDepartamento = New Global.System.Data.DataColumn("Departamento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDepartamento)
+            Me.columnSubDepartamento = New Global.System.Data.DataColumn("SubDepartamento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubDepartamento)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnRuta_Grafico = New Global.System.Data.DataColumn("Ruta_Grafico", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRuta_Grafico)
         End Sub
 
         Public Function NewVistaJalsavelndaDepAsociadosPerfilRow() As VistaJalsavelndaDepAsociadosPerfilRow
@@ -2343,6 +2590,71 @@ Partial Public Class DsArticulosJalsavelnda
             MyBase.New(rb)
             Me.tableVistaJalsavelndaDepAsociadosPerfil = CType(Me.Table,VistaJalsavelndaDepAsociadosPerfilDataTable)
         End Sub
+
+        Public Property Perfil() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.PerfilColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Perfil' in table 'VistaJalsavelndaDepAsociadosPerfil' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.PerfilColumn) = value
+            End Set
+        End Property
+
+        Public Property Departamento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.DepartamentoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Departamento' in table 'VistaJalsavelndaDepAsociadosPerfil' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.DepartamentoColumn) = value
+            End Set
+        End Property
+
+        Public Property SubDepartamento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.SubDepartamentoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SubDepartamento' in table 'VistaJalsavelndaDepAsociadosPerfil' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.SubDepartamentoColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'VistaJalsavelndaDepAsociadosPerfil' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Ruta_Grafico() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.Ruta_GraficoColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Ruta_Grafico' in table 'VistaJalsavelndaDepAsociadosPerfil' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaDepAsociadosPerfil.Ruta_GraficoColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class VistaJalsavelndaDepAsociadosPerfilRowChangeEvent
@@ -2374,6 +2686,32 @@ Partial Public Class DsArticulosJalsavelnda
     Partial Public Class VistaJalsavelndaSuplementosDataTable
         Inherits Global.System.Data.TypedTableBase(Of VistaJalsavelndaSuplementosRow)
 
+        Private columnCodigoPerfilSupl As Global.System.Data.DataColumn
+
+        Private columnCod_Articulo As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnDescripcion_Adicional As Global.System.Data.DataColumn
+
+        Private columnDescripcion_Ampliada As Global.System.Data.DataColumn
+
+        Private columnRutaGrafico_SyleNex As Global.System.Data.DataColumn
+
+        Private columnPVP1 As Global.System.Data.DataColumn
+
+        Private columnPVP2 As Global.System.Data.DataColumn
+
+        Private columnPVP3 As Global.System.Data.DataColumn
+
+        Private columnPVP4 As Global.System.Data.DataColumn
+
+        Private columnPVP5 As Global.System.Data.DataColumn
+
+        Private columnSuplemento_Incluido As Global.System.Data.DataColumn
+
+        Private columnSumarPrecioAlAnyadir As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "VistaJalsavelndaSuplementos"
@@ -2397,6 +2735,84 @@ Partial Public Class DsArticulosJalsavelnda
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodigoPerfilSuplColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigoPerfilSupl
+            End Get
+        End Property
+
+        Public ReadOnly Property Cod_ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCod_Articulo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property Descripcion_AdicionalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion_Adicional
+            End Get
+        End Property
+
+        Public ReadOnly Property Descripcion_AmpliadaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion_Ampliada
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaGrafico_SyleNexColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaGrafico_SyleNex
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP1
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP2
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP3
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP4
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP5
+            End Get
+        End Property
+
+        Public ReadOnly Property Suplemento_IncluidoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSuplemento_Incluido
+            End Get
+        End Property
+
+        Public ReadOnly Property SumarPrecioAlAnyadirColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSumarPrecioAlAnyadir
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2434,9 +2850,48 @@ Partial Public Class DsArticulosJalsavelnda
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigoPerfilSupl = MyBase.Columns("CodigoPerfilSupl")
+            Me.columnCod_Articulo = MyBase.Columns("Cod_Articulo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnDescripcion_Adicional = MyBase.Columns("Descripcion_Adicional")
+            Me.columnDescripcion_Ampliada = MyBase.Columns("Descripcion_Ampliada")
+            Me.columnRutaGrafico_SyleNex = MyBase.Columns("RutaGrafico_SyleNex")
+            Me.columnPVP1 = MyBase.Columns("PVP1")
+            Me.columnPVP2 = MyBase.Columns("PVP2")
+            Me.columnPVP3 = MyBase.Columns("PVP3")
+            Me.columnPVP4 = MyBase.Columns("PVP4")
+            Me.columnPVP5 = MyBase.Columns("PVP5")
+            Me.columnSuplemento_Incluido = MyBase.Columns("Suplemento_Incluido")
+            Me.columnSumarPrecioAlAnyadir = MyBase.Columns("SumarPrecioAlAnyadir")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigoPerfilSupl = New Global.System.Data.DataColumn("CodigoPerfilSupl", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoPerfilSupl)
+            Me.columnCod_Articulo = New Global.System.Data.DataColumn("Cod_Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Articulo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnDescripcion_Adicional = New Global.System.Data.DataColumn("Descripcion_Adicional", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion_Adicional)
+            Me.columnDescripcion_Ampliada = New Global.System.Data.DataColumn("Descripcion_Ampliada", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion_Ampliada)
+            Me.columnRutaGrafico_SyleNex = New Global.System.Data.DataColumn("RutaGrafico_SyleNex", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaGrafico_SyleNex)
+            Me.columnPVP1 = New Global.System.Data.DataColumn("PVP1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP1)
+            Me.columnPVP2 = New Global.System.Data.DataColumn("PVP2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP2)
+            Me.columnPVP3 = New Global.System.Data.DataColumn("PVP3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP3)
+            Me.columnPVP4 = New Global.System.Data.DataColumn("PVP4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP4)
+            Me.columnPVP5 = New Global.System.Data.DataColumn("PVP5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP5)
+            Me.columnSuplemento_Incluido = New Global.System.Data.DataColumn("Suplemento_Incluido", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSuplemento_Incluido)
+            Me.columnSumarPrecioAlAnyadir = New Global.System.Data.DataColumn("SumarPrecioAlAnyadir", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSumarPrecioAlAnyadir)
         End Sub
 
         Public Function NewVistaJalsavelndaSuplementosRow() As VistaJalsavelndaSuplementosRow
@@ -2485,6 +2940,175 @@ Partial Public Class DsArticulosJalsavelnda
             MyBase.New(rb)
             Me.tableVistaJalsavelndaSuplementos = CType(Me.Table,VistaJalsavelndaSuplementosDataTable)
         End Sub
+
+        Public Property CodigoPerfilSupl() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.CodigoPerfilSuplColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoPerfilSupl' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.CodigoPerfilSuplColumn) = value
+            End Set
+        End Property
+
+        Public Property Cod_Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.Cod_ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Articulo' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.Cod_ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion_Adicional() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.Descripcion_AdicionalColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_Adicional' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.Descripcion_AdicionalColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion_Ampliada() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.Descripcion_AmpliadaColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion_Ampliada' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.Descripcion_AmpliadaColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaGrafico_SyleNex() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.RutaGrafico_SyleNexColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaGrafico_SyleNex' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.RutaGrafico_SyleNexColumn) = value
+            End Set
+        End Property
+
+        Public Property PVP1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.PVP1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP1' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.PVP1Column) = value
+            End Set
+        End Property
+
+        Public Property PVP2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.PVP2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP2' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.PVP2Column) = value
+            End Set
+        End Property
+
+        Public Property PVP3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.PVP3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP3' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.PVP3Column) = value
+            End Set
+        End Property
+
+        Public Property PVP4() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.PVP4Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP4' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.PVP4Column) = value
+            End Set
+        End Property
+
+        Public Property PVP5() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.PVP5Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP5' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.PVP5Column) = value
+            End Set
+        End Property
+
+        Public Property Suplemento_Incluido() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.Suplemento_IncluidoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Suplemento_Incluido' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.Suplemento_IncluidoColumn) = value
+            End Set
+        End Property
+
+        Public Property SumarPrecioAlAnyadir() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableVistaJalsavelndaSuplementos.SumarPrecioAlAnyadirColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SumarPrecioAlAnyadir' in table 'VistaJalsavelndaSuplementos' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVistaJalsavelndaSuplementos.SumarPrecioAlAnyadirColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class VistaJalsavelndaSuplementosRowChangeEvent
@@ -2516,6 +3140,42 @@ Partial Public Class DsArticulosJalsavelnda
     Partial Public Class ProprocionesJalsavelndaDataTable
         Inherits Global.System.Data.TypedTableBase(Of ProprocionesJalsavelndaRow)
 
+        Private columnCodigoArticulo As Global.System.Data.DataColumn
+
+        Private columnNumProporcion As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnPVP1 As Global.System.Data.DataColumn
+
+        Private columnPVP2 As Global.System.Data.DataColumn
+
+        Private columnPVP3 As Global.System.Data.DataColumn
+
+        Private columnPVP4 As Global.System.Data.DataColumn
+
+        Private columnPVP5 As Global.System.Data.DataColumn
+
+        Private columnDto1 As Global.System.Data.DataColumn
+
+        Private columnDto2 As Global.System.Data.DataColumn
+
+        Private columnDto3 As Global.System.Data.DataColumn
+
+        Private columnDto4 As Global.System.Data.DataColumn
+
+        Private columnDto5 As Global.System.Data.DataColumn
+
+        Private columnPrecioConDto1 As Global.System.Data.DataColumn
+
+        Private columnPrecioConDto2 As Global.System.Data.DataColumn
+
+        Private columnPrecioConDto3 As Global.System.Data.DataColumn
+
+        Private columnPrecioConDto4 As Global.System.Data.DataColumn
+
+        Private columnPrecioConDto5 As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "ProprocionesJalsavelnda"
@@ -2539,6 +3199,114 @@ Partial Public Class DsArticulosJalsavelnda
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodigoArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigoArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property NumProporcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumProporcion
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP1
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP2
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP3
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP4
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP5
+            End Get
+        End Property
+
+        Public ReadOnly Property Dto1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDto1
+            End Get
+        End Property
+
+        Public ReadOnly Property Dto2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDto2
+            End Get
+        End Property
+
+        Public ReadOnly Property Dto3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDto3
+            End Get
+        End Property
+
+        Public ReadOnly Property Dto4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDto4
+            End Get
+        End Property
+
+        Public ReadOnly Property Dto5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDto5
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioConDto1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecioConDto1
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioConDto2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecioConDto2
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioConDto3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecioConDto3
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioConDto4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecioConDto4
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioConDto5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecioConDto5
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2565,6 +3333,14 @@ Partial Public Class DsArticulosJalsavelnda
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddProprocionesJalsavelndaRow(ByVal CodigoArticulo As Decimal, ByVal NumProporcion As Decimal, ByVal Descripcion As String, ByVal PVP1 As Decimal, ByVal PVP2 As Decimal, ByVal PVP3 As Decimal, ByVal PVP4 As Decimal, ByVal PVP5 As Decimal, ByVal Dto1 As Decimal, ByVal Dto2 As Decimal, ByVal Dto3 As Decimal, ByVal Dto4 As Decimal, ByVal Dto5 As Decimal, ByVal PrecioConDto1 As Decimal, ByVal PrecioConDto2 As Decimal, ByVal PrecioConDto3 As Decimal, ByVal PrecioConDto4 As Decimal, ByVal PrecioConDto5 As Decimal) As ProprocionesJalsavelndaRow
+            Dim rowProprocionesJalsavelndaRow As ProprocionesJalsavelndaRow = CType(Me.NewRow,ProprocionesJalsavelndaRow)
+            Dim columnValuesArray() As Object = New Object() {CodigoArticulo, NumProporcion, Descripcion, PVP1, PVP2, PVP3, PVP4, PVP5, Dto1, Dto2, Dto3, Dto4, Dto5, PrecioConDto1, PrecioConDto2, PrecioConDto3, PrecioConDto4, PrecioConDto5}
+            rowProprocionesJalsavelndaRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowProprocionesJalsavelndaRow)
+            Return rowProprocionesJalsavelndaRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As ProprocionesJalsavelndaDataTable = CType(MyBase.Clone,ProprocionesJalsavelndaDataTable)
             cln.InitVars
@@ -2576,9 +3352,63 @@ Partial Public Class DsArticulosJalsavelnda
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigoArticulo = MyBase.Columns("CodigoArticulo")
+            Me.columnNumProporcion = MyBase.Columns("NumProporcion")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnPVP1 = MyBase.Columns("PVP1")
+            Me.columnPVP2 = MyBase.Columns("PVP2")
+            Me.columnPVP3 = MyBase.Columns("PVP3")
+            Me.columnPVP4 = MyBase.Columns("PVP4")
+            Me.columnPVP5 = MyBase.Columns("PVP5")
+            Me.columnDto1 = MyBase.Columns("Dto1")
+            Me.columnDto2 = MyBase.Columns("Dto2")
+            Me.columnDto3 = MyBase.Columns("Dto3")
+            Me.columnDto4 = MyBase.Columns("Dto4")
+            Me.columnDto5 = MyBase.Columns("Dto5")
+            Me.columnPrecioConDto1 = MyBase.Columns("PrecioConDto1")
+            Me.columnPrecioConDto2 = MyBase.Columns("PrecioConDto2")
+            Me.columnPrecioConDto3 = MyBase.Columns("PrecioConDto3")
+            Me.columnPrecioConDto4 = MyBase.Columns("PrecioConDto4")
+            Me.columnPrecioConDto5 = MyBase.Columns("PrecioConDto5")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigoArticulo = New Global.System.Data.DataColumn("CodigoArticulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigoArticulo)
+            Me.columnNumProporcion = New Global.System.Data.DataColumn("NumProporcion", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumProporcion)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnPVP1 = New Global.System.Data.DataColumn("PVP1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP1)
+            Me.columnPVP2 = New Global.System.Data.DataColumn("PVP2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP2)
+            Me.columnPVP3 = New Global.System.Data.DataColumn("PVP3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP3)
+            Me.columnPVP4 = New Global.System.Data.DataColumn("PVP4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP4)
+            Me.columnPVP5 = New Global.System.Data.DataColumn("PVP5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP5)
+            Me.columnDto1 = New Global.System.Data.DataColumn("Dto1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDto1)
+            Me.columnDto2 = New Global.System.Data.DataColumn("Dto2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDto2)
+            Me.columnDto3 = New Global.System.Data.DataColumn("Dto3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDto3)
+            Me.columnDto4 = New Global.System.Data.DataColumn("Dto4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDto4)
+            Me.columnDto5 = New Global.System.Data.DataColumn("Dto5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDto5)
+            Me.columnPrecioConDto1 = New Global.System.Data.DataColumn("PrecioConDto1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioConDto1)
+            Me.columnPrecioConDto2 = New Global.System.Data.DataColumn("PrecioConDto2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioConDto2)
+            Me.columnPrecioConDto3 = New Global.System.Data.DataColumn("PrecioConDto3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioConDto3)
+            Me.columnPrecioConDto4 = New Global.System.Data.DataColumn("PrecioConDto4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioConDto4)
+            Me.columnPrecioConDto5 = New Global.System.Data.DataColumn("PrecioConDto5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioConDto5)
         End Sub
 
         Public Function NewProprocionesJalsavelndaRow() As ProprocionesJalsavelndaRow
@@ -2627,6 +3457,240 @@ Partial Public Class DsArticulosJalsavelnda
             MyBase.New(rb)
             Me.tableProprocionesJalsavelnda = CType(Me.Table,ProprocionesJalsavelndaDataTable)
         End Sub
+
+        Public Property CodigoArticulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.CodigoArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'CodigoArticulo' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.CodigoArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property NumProporcion() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.NumProporcionColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'NumProporcion' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.NumProporcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property PVP1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PVP1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP1' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PVP1Column) = value
+            End Set
+        End Property
+
+        Public Property PVP2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PVP2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP2' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PVP2Column) = value
+            End Set
+        End Property
+
+        Public Property PVP3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PVP3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP3' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PVP3Column) = value
+            End Set
+        End Property
+
+        Public Property PVP4() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PVP4Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP4' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PVP4Column) = value
+            End Set
+        End Property
+
+        Public Property PVP5() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PVP5Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP5' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PVP5Column) = value
+            End Set
+        End Property
+
+        Public Property Dto1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.Dto1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto1' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.Dto1Column) = value
+            End Set
+        End Property
+
+        Public Property Dto2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.Dto2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto2' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.Dto2Column) = value
+            End Set
+        End Property
+
+        Public Property Dto3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.Dto3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto3' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.Dto3Column) = value
+            End Set
+        End Property
+
+        Public Property Dto4() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.Dto4Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto4' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.Dto4Column) = value
+            End Set
+        End Property
+
+        Public Property Dto5() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.Dto5Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Dto5' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.Dto5Column) = value
+            End Set
+        End Property
+
+        Public Property PrecioConDto1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PrecioConDto1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioConDto1' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PrecioConDto1Column) = value
+            End Set
+        End Property
+
+        Public Property PrecioConDto2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PrecioConDto2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioConDto2' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PrecioConDto2Column) = value
+            End Set
+        End Property
+
+        Public Property PrecioConDto3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PrecioConDto3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioConDto3' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PrecioConDto3Column) = value
+            End Set
+        End Property
+
+        Public Property PrecioConDto4() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PrecioConDto4Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioConDto4' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PrecioConDto4Column) = value
+            End Set
+        End Property
+
+        Public Property PrecioConDto5() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableProprocionesJalsavelnda.PrecioConDto5Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioConDto5' in table 'ProprocionesJalsavelnda' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableProprocionesJalsavelnda.PrecioConDto5Column) = value
+            End Set
+        End Property
     End Class
 
     Public Class ProprocionesJalsavelndaRowChangeEvent

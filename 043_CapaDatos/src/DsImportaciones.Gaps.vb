@@ -1318,6 +1318,38 @@ Partial Public Class DsImportaciones
     Partial Public Class DTGalnetorDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTGalnetorRow)
 
+        Private columnAlbaCAlmacen As Global.System.Data.DataColumn
+
+        Private columnAlbaCProveedor As Global.System.Data.DataColumn
+
+        Private columnArtDepartamento As Global.System.Data.DataColumn
+
+        Private columnArtFamilia As Global.System.Data.DataColumn
+
+        Private columnArtSubfamilia As Global.System.Data.DataColumn
+
+        Private columnFicheroAlbaC As Global.System.Data.DataColumn
+
+        Private columnFicheroAlternativos As Global.System.Data.DataColumn
+
+        Private columnFicheroArticulos As Global.System.Data.DataColumn
+
+        Private columnFicheroOfertas As Global.System.Data.DataColumn
+
+        Private columnFicheroRapport As Global.System.Data.DataColumn
+
+        Private columnIvaE As Global.System.Data.DataColumn
+
+        Private columnIvaL As Global.System.Data.DataColumn
+
+        Private columnIvaN As Global.System.Data.DataColumn
+
+        Private columnIvaR As Global.System.Data.DataColumn
+
+        Private columnRapport As Global.System.Data.DataColumn
+
+        Private columnSobreArticulos As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTGalnetor"
@@ -1341,6 +1373,102 @@ Partial Public Class DsImportaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property AlbaCAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtDepartamentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtDepartamento
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtSubfamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtSubfamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroAlbaCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroAlbaC
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroAlternativosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroAlternativos
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroOfertasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroOfertas
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroRapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaE
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaL
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaNColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaN
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaR
+            End Get
+        End Property
+
+        Public ReadOnly Property RapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property SobreArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSobreArticulos
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1378,9 +1506,57 @@ Partial Public Class DsImportaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnAlbaCAlmacen = MyBase.Columns("AlbaCAlmacen")
+            Me.columnAlbaCProveedor = MyBase.Columns("AlbaCProveedor")
+            Me.columnArtDepartamento = MyBase.Columns("ArtDepartamento")
+            Me.columnArtFamilia = MyBase.Columns("ArtFamilia")
+            Me.columnArtSubfamilia = MyBase.Columns("ArtSubfamilia")
+            Me.columnFicheroAlbaC = MyBase.Columns("FicheroAlbaC")
+            Me.columnFicheroAlternativos = MyBase.Columns("FicheroAlternativos")
+            Me.columnFicheroArticulos = MyBase.Columns("FicheroArticulos")
+            Me.columnFicheroOfertas = MyBase.Columns("FicheroOfertas")
+            Me.columnFicheroRapport = MyBase.Columns("FicheroRapport")
+            Me.columnIvaE = MyBase.Columns("IvaE")
+            Me.columnIvaL = MyBase.Columns("IvaL")
+            Me.columnIvaN = MyBase.Columns("IvaN")
+            Me.columnIvaR = MyBase.Columns("IvaR")
+            Me.columnRapport = MyBase.Columns("Rapport")
+            Me.columnSobreArticulos = MyBase.Columns("SobreArticulos")
         End Sub
 
         Private Sub InitClass()
+            Me.columnAlbaCAlmacen = New Global.System.Data.DataColumn("AlbaCAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCAlmacen)
+            Me.columnAlbaCProveedor = New Global.System.Data.DataColumn("AlbaCProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCProveedor)
+            Me.columnArtDepartamento = New Global.System.Data.DataColumn("ArtDepartamento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtDepartamento)
+            Me.columnArtFamilia = New Global.System.Data.DataColumn("ArtFamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtFamilia)
+            Me.columnArtSubfamilia = New Global.System.Data.DataColumn("ArtSubfamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtSubfamilia)
+            Me.columnFicheroAlbaC = New Global.System.Data.DataColumn("FicheroAlbaC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroAlbaC)
+            Me.columnFicheroAlternativos = New Global.System.Data.DataColumn("FicheroAlternativos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroAlternativos)
+            Me.columnFicheroArticulos = New Global.System.Data.DataColumn("FicheroArticulos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroArticulos)
+            Me.columnFicheroOfertas = New Global.System.Data.DataColumn("FicheroOfertas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroOfertas)
+            Me.columnFicheroRapport = New Global.System.Data.DataColumn("FicheroRapport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroRapport)
+            Me.columnIvaE = New Global.System.Data.DataColumn("IvaE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaE)
+            Me.columnIvaL = New Global.System.Data.DataColumn("IvaL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaL)
+            Me.columnIvaN = New Global.System.Data.DataColumn("IvaN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaN)
+            Me.columnIvaR = New Global.System.Data.DataColumn("IvaR", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaR)
+            Me.columnRapport = New Global.System.Data.DataColumn("Rapport", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRapport)
+            Me.columnSobreArticulos = New Global.System.Data.DataColumn("SobreArticulos", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSobreArticulos)
         End Sub
 
         Public Function NewDTGalnetorRow() As DTGalnetorRow
@@ -1429,6 +1605,214 @@ Partial Public Class DsImportaciones
             MyBase.New(rb)
             Me.tableDTGalnetor = CType(Me.Table,DTGalnetorDataTable)
         End Sub
+
+        Public Property AlbaCAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.AlbaCAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCAlmacen' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.AlbaCAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.AlbaCProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCProveedor' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.AlbaCProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtDepartamento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.ArtDepartamentoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtDepartamento' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.ArtDepartamentoColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtFamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.ArtFamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtFamilia' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.ArtFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtSubfamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.ArtSubfamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtSubfamilia' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.ArtSubfamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroAlbaC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.FicheroAlbaCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroAlbaC' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.FicheroAlbaCColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroAlternativos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.FicheroAlternativosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroAlternativos' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.FicheroAlternativosColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroArticulos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.FicheroArticulosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroArticulos' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.FicheroArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroOfertas() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.FicheroOfertasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroOfertas' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.FicheroOfertasColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroRapport() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.FicheroRapportColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroRapport' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.FicheroRapportColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaE() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.IvaEColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaE' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.IvaEColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaL() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.IvaLColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaL' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.IvaLColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaN() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.IvaNColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaN' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.IvaNColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaR() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.IvaRColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaR' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.IvaRColumn) = value
+            End Set
+        End Property
+
+        Public Property Rapport() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.RapportColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rapport' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.RapportColumn) = value
+            End Set
+        End Property
+
+        Public Property SobreArticulos() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor.SobreArticulosColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreArticulos' in table 'DTGalnetor' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor.SobreArticulosColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class DTGalnetorRowChangeEvent
@@ -1460,6 +1844,22 @@ Partial Public Class DsImportaciones
     Partial Public Class DTZensalixDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTZensalixRow)
 
+        Private columnAlbaCAlmacen As Global.System.Data.DataColumn
+
+        Private columnAlbaCProveedor As Global.System.Data.DataColumn
+
+        Private columnFicheroRapport As Global.System.Data.DataColumn
+
+        Private columnRapport As Global.System.Data.DataColumn
+
+        Private columnRutaAlbaC As Global.System.Data.DataColumn
+
+        Private columnRutaArticulos As Global.System.Data.DataColumn
+
+        Private columnRutaOfertas As Global.System.Data.DataColumn
+
+        Private columnSobreArticulos As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTZensalix"
@@ -1483,6 +1883,54 @@ Partial Public Class DsImportaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property AlbaCAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroRapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property RapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaAlbaCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaAlbaC
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaOfertasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaOfertas
+            End Get
+        End Property
+
+        Public ReadOnly Property SobreArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSobreArticulos
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1520,9 +1968,33 @@ Partial Public Class DsImportaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnAlbaCAlmacen = MyBase.Columns("AlbaCAlmacen")
+            Me.columnAlbaCProveedor = MyBase.Columns("AlbaCProveedor")
+            Me.columnFicheroRapport = MyBase.Columns("FicheroRapport")
+            Me.columnRapport = MyBase.Columns("Rapport")
+            Me.columnRutaAlbaC = MyBase.Columns("RutaAlbaC")
+            Me.columnRutaArticulos = MyBase.Columns("RutaArticulos")
+            Me.columnRutaOfertas = MyBase.Columns("RutaOfertas")
+            Me.columnSobreArticulos = MyBase.Columns("SobreArticulos")
         End Sub
 
         Private Sub InitClass()
+            Me.columnAlbaCAlmacen = New Global.System.Data.DataColumn("AlbaCAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCAlmacen)
+            Me.columnAlbaCProveedor = New Global.System.Data.DataColumn("AlbaCProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCProveedor)
+            Me.columnFicheroRapport = New Global.System.Data.DataColumn("FicheroRapport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroRapport)
+            Me.columnRapport = New Global.System.Data.DataColumn("Rapport", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRapport)
+            Me.columnRutaAlbaC = New Global.System.Data.DataColumn("RutaAlbaC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaAlbaC)
+            Me.columnRutaArticulos = New Global.System.Data.DataColumn("RutaArticulos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaArticulos)
+            Me.columnRutaOfertas = New Global.System.Data.DataColumn("RutaOfertas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaOfertas)
+            Me.columnSobreArticulos = New Global.System.Data.DataColumn("SobreArticulos", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSobreArticulos)
         End Sub
 
         Public Function NewDTZensalixRow() As DTZensalixRow
@@ -1571,6 +2043,110 @@ Partial Public Class DsImportaciones
             MyBase.New(rb)
             Me.tableDTZensalix = CType(Me.Table,DTZensalixDataTable)
         End Sub
+
+        Public Property AlbaCAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix.AlbaCAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCAlmacen' in table 'DTZensalix' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix.AlbaCAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix.AlbaCProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCProveedor' in table 'DTZensalix' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix.AlbaCProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroRapport() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix.FicheroRapportColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroRapport' in table 'DTZensalix' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix.FicheroRapportColumn) = value
+            End Set
+        End Property
+
+        Public Property Rapport() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix.RapportColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rapport' in table 'DTZensalix' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix.RapportColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaAlbaC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix.RutaAlbaCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaAlbaC' in table 'DTZensalix' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix.RutaAlbaCColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaArticulos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix.RutaArticulosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaArticulos' in table 'DTZensalix' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix.RutaArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaOfertas() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix.RutaOfertasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaOfertas' in table 'DTZensalix' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix.RutaOfertasColumn) = value
+            End Set
+        End Property
+
+        Public Property SobreArticulos() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix.SobreArticulosColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreArticulos' in table 'DTZensalix' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix.SobreArticulosColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class DTZensalixRowChangeEvent
@@ -1602,6 +2178,28 @@ Partial Public Class DsImportaciones
     Partial Public Class DTZensalix2DataTable
         Inherits Global.System.Data.TypedTableBase(Of DTZensalix2Row)
 
+        Private columnRutaArticulos As Global.System.Data.DataColumn
+
+        Private columnRutaAlbaC As Global.System.Data.DataColumn
+
+        Private columnFicheroRapport As Global.System.Data.DataColumn
+
+        Private columnFamArticulos As Global.System.Data.DataColumn
+
+        Private columnSubfamArticulos As Global.System.Data.DataColumn
+
+        Private columnDeptoArticulos As Global.System.Data.DataColumn
+
+        Private columnAlbaCProveedor As Global.System.Data.DataColumn
+
+        Private columnAlbaCAlmacen As Global.System.Data.DataColumn
+
+        Private columnPrecioConIVA As Global.System.Data.DataColumn
+
+        Private columnRapport As Global.System.Data.DataColumn
+
+        Private columnSobreArticulos As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTZensalix2"
@@ -1625,6 +2223,72 @@ Partial Public Class DsImportaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property RutaArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaAlbaCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaAlbaC
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroRapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property FamArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFamArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property SubfamArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubfamArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property DeptoArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeptoArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioConIVAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecioConIVA
+            End Get
+        End Property
+
+        Public ReadOnly Property RapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property SobreArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSobreArticulos
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1662,9 +2326,42 @@ Partial Public Class DsImportaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnRutaArticulos = MyBase.Columns("RutaArticulos")
+            Me.columnRutaAlbaC = MyBase.Columns("RutaAlbaC")
+            Me.columnFicheroRapport = MyBase.Columns("FicheroRapport")
+            Me.columnFamArticulos = MyBase.Columns("FamArticulos")
+            Me.columnSubfamArticulos = MyBase.Columns("SubfamArticulos")
+            Me.columnDeptoArticulos = MyBase.Columns("DeptoArticulos")
+            Me.columnAlbaCProveedor = MyBase.Columns("AlbaCProveedor")
+            Me.columnAlbaCAlmacen = MyBase.Columns("AlbaCAlmacen")
+            Me.columnPrecioConIVA = MyBase.Columns("PrecioConIVA")
+            Me.columnRapport = MyBase.Columns("Rapport")
+            Me.columnSobreArticulos = MyBase.Columns("SobreArticulos")
         End Sub
 
         Private Sub InitClass()
+            Me.columnRutaArticulos = New Global.System.Data.DataColumn("RutaArticulos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaArticulos)
+            Me.columnRutaAlbaC = New Global.System.Data.DataColumn("RutaAlbaC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaAlbaC)
+            Me.columnFicheroRapport = New Global.System.Data.DataColumn("FicheroRapport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroRapport)
+            Me.columnFamArticulos = New Global.System.Data.DataColumn("FamArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFamArticulos)
+            Me.columnSubfamArticulos = New Global.System.Data.DataColumn("SubfamArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubfamArticulos)
+            Me.columnDeptoArticulos = New Global.System.Data.DataColumn("DeptoArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeptoArticulos)
+            Me.columnAlbaCProveedor = New Global.System.Data.DataColumn("AlbaCProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCProveedor)
+            Me.columnAlbaCAlmacen = New Global.System.Data.DataColumn("AlbaCAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCAlmacen)
+            Me.columnPrecioConIVA = New Global.System.Data.DataColumn("PrecioConIVA", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioConIVA)
+            Me.columnRapport = New Global.System.Data.DataColumn("Rapport", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRapport)
+            Me.columnSobreArticulos = New Global.System.Data.DataColumn("SobreArticulos", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSobreArticulos)
         End Sub
 
         Public Function NewDTZensalix2Row() As DTZensalix2Row
@@ -1713,6 +2410,149 @@ Partial Public Class DsImportaciones
             MyBase.New(rb)
             Me.tableDTZensalix2 = CType(Me.Table,DTZensalix2DataTable)
         End Sub
+
+        Public Property RutaArticulos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.RutaArticulosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaArticulos' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.RutaArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaAlbaC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.RutaAlbaCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaAlbaC' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.RutaAlbaCColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroRapport() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.FicheroRapportColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroRapport' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.FicheroRapportColumn) = value
+            End Set
+        End Property
+
+        Public Property FamArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.FamArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FamArticulos' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.FamArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property SubfamArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.SubfamArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SubfamArticulos' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.SubfamArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property DeptoArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.DeptoArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DeptoArticulos' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.DeptoArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.AlbaCProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCProveedor' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.AlbaCProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.AlbaCAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCAlmacen' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.AlbaCAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property PrecioConIVA() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.PrecioConIVAColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioConIVA' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.PrecioConIVAColumn) = value
+            End Set
+        End Property
+
+        Public Property Rapport() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.RapportColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rapport' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.RapportColumn) = value
+            End Set
+        End Property
+
+        Public Property SobreArticulos() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix2.SobreArticulosColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreArticulos' in table 'DTZensalix2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix2.SobreArticulosColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class DTZensalix2RowChangeEvent
@@ -1744,6 +2584,38 @@ Partial Public Class DsImportaciones
     Partial Public Class DTTeldalinDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTTeldalinRow)
 
+        Private columnAlbaCAlmacen As Global.System.Data.DataColumn
+
+        Private columnAlbaCProveedor As Global.System.Data.DataColumn
+
+        Private columnArtDepartamento As Global.System.Data.DataColumn
+
+        Private columnArtFamilia As Global.System.Data.DataColumn
+
+        Private columnArtSubfamilia As Global.System.Data.DataColumn
+
+        Private columnFicheroAlbaC As Global.System.Data.DataColumn
+
+        Private columnFicheroAlternativos As Global.System.Data.DataColumn
+
+        Private columnFicheroArticulos As Global.System.Data.DataColumn
+
+        Private columnFicheroOfertas As Global.System.Data.DataColumn
+
+        Private columnFicheroRapport As Global.System.Data.DataColumn
+
+        Private columnIvaE As Global.System.Data.DataColumn
+
+        Private columnIvaL As Global.System.Data.DataColumn
+
+        Private columnIvaN As Global.System.Data.DataColumn
+
+        Private columnIvaR As Global.System.Data.DataColumn
+
+        Private columnRapport As Global.System.Data.DataColumn
+
+        Private columnSobreArticulos As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTTeldalin"
@@ -1767,6 +2639,102 @@ Partial Public Class DsImportaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property AlbaCAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtDepartamentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtDepartamento
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtSubfamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtSubfamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroAlbaCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroAlbaC
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroAlternativosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroAlternativos
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroOfertasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroOfertas
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroRapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaE
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaL
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaNColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaN
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaR
+            End Get
+        End Property
+
+        Public ReadOnly Property RapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property SobreArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSobreArticulos
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -1804,9 +2772,57 @@ Partial Public Class DsImportaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnAlbaCAlmacen = MyBase.Columns("AlbaCAlmacen")
+            Me.columnAlbaCProveedor = MyBase.Columns("AlbaCProveedor")
+            Me.columnArtDepartamento = MyBase.Columns("ArtDepartamento")
+            Me.columnArtFamilia = MyBase.Columns("ArtFamilia")
+            Me.columnArtSubfamilia = MyBase.Columns("ArtSubfamilia")
+            Me.columnFicheroAlbaC = MyBase.Columns("FicheroAlbaC")
+            Me.columnFicheroAlternativos = MyBase.Columns("FicheroAlternativos")
+            Me.columnFicheroArticulos = MyBase.Columns("FicheroArticulos")
+            Me.columnFicheroOfertas = MyBase.Columns("FicheroOfertas")
+            Me.columnFicheroRapport = MyBase.Columns("FicheroRapport")
+            Me.columnIvaE = MyBase.Columns("IvaE")
+            Me.columnIvaL = MyBase.Columns("IvaL")
+            Me.columnIvaN = MyBase.Columns("IvaN")
+            Me.columnIvaR = MyBase.Columns("IvaR")
+            Me.columnRapport = MyBase.Columns("Rapport")
+            Me.columnSobreArticulos = MyBase.Columns("SobreArticulos")
         End Sub
 
         Private Sub InitClass()
+            Me.columnAlbaCAlmacen = New Global.System.Data.DataColumn("AlbaCAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCAlmacen)
+            Me.columnAlbaCProveedor = New Global.System.Data.DataColumn("AlbaCProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCProveedor)
+            Me.columnArtDepartamento = New Global.System.Data.DataColumn("ArtDepartamento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtDepartamento)
+            Me.columnArtFamilia = New Global.System.Data.DataColumn("ArtFamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtFamilia)
+            Me.columnArtSubfamilia = New Global.System.Data.DataColumn("ArtSubfamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtSubfamilia)
+            Me.columnFicheroAlbaC = New Global.System.Data.DataColumn("FicheroAlbaC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroAlbaC)
+            Me.columnFicheroAlternativos = New Global.System.Data.DataColumn("FicheroAlternativos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroAlternativos)
+            Me.columnFicheroArticulos = New Global.System.Data.DataColumn("FicheroArticulos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroArticulos)
+            Me.columnFicheroOfertas = New Global.System.Data.DataColumn("FicheroOfertas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroOfertas)
+            Me.columnFicheroRapport = New Global.System.Data.DataColumn("FicheroRapport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroRapport)
+            Me.columnIvaE = New Global.System.Data.DataColumn("IvaE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaE)
+            Me.columnIvaL = New Global.System.Data.DataColumn("IvaL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaL)
+            Me.columnIvaN = New Global.System.Data.DataColumn("IvaN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaN)
+            Me.columnIvaR = New Global.System.Data.DataColumn("IvaR", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaR)
+            Me.columnRapport = New Global.System.Data.DataColumn("Rapport", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRapport)
+            Me.columnSobreArticulos = New Global.System.Data.DataColumn("SobreArticulos", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSobreArticulos)
         End Sub
 
         Public Function NewDTTeldalinRow() As DTTeldalinRow
@@ -1855,6 +2871,214 @@ Partial Public Class DsImportaciones
             MyBase.New(rb)
             Me.tableDTTeldalin = CType(Me.Table,DTTeldalinDataTable)
         End Sub
+
+        Public Property AlbaCAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.AlbaCAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCAlmacen' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.AlbaCAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.AlbaCProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCProveedor' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.AlbaCProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtDepartamento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.ArtDepartamentoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtDepartamento' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.ArtDepartamentoColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtFamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.ArtFamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtFamilia' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.ArtFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtSubfamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.ArtSubfamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtSubfamilia' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.ArtSubfamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroAlbaC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.FicheroAlbaCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroAlbaC' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.FicheroAlbaCColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroAlternativos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.FicheroAlternativosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroAlternativos' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.FicheroAlternativosColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroArticulos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.FicheroArticulosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroArticulos' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.FicheroArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroOfertas() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.FicheroOfertasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroOfertas' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.FicheroOfertasColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroRapport() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.FicheroRapportColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroRapport' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.FicheroRapportColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaE() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.IvaEColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaE' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.IvaEColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaL() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.IvaLColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaL' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.IvaLColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaN() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.IvaNColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaN' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.IvaNColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaR() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.IvaRColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaR' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.IvaRColumn) = value
+            End Set
+        End Property
+
+        Public Property Rapport() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.RapportColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rapport' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.RapportColumn) = value
+            End Set
+        End Property
+
+        Public Property SobreArticulos() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTTeldalin.SobreArticulosColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreArticulos' in table 'DTTeldalin' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTTeldalin.SobreArticulosColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class DTTeldalinRowChangeEvent
@@ -2028,6 +3252,28 @@ Partial Public Class DsImportaciones
     Partial Public Class DTZensalix4DataTable
         Inherits Global.System.Data.TypedTableBase(Of DTZensalix4Row)
 
+        Private columnAlbaCAlmacen As Global.System.Data.DataColumn
+
+        Private columnAlbaCProveedor As Global.System.Data.DataColumn
+
+        Private columnDeptoArticulos As Global.System.Data.DataColumn
+
+        Private columnFamArticulos As Global.System.Data.DataColumn
+
+        Private columnFicheroRapport As Global.System.Data.DataColumn
+
+        Private columnPrecioConIVA As Global.System.Data.DataColumn
+
+        Private columnRapport As Global.System.Data.DataColumn
+
+        Private columnRutaAlbaC As Global.System.Data.DataColumn
+
+        Private columnRutaArticulos As Global.System.Data.DataColumn
+
+        Private columnSobreArticulos As Global.System.Data.DataColumn
+
+        Private columnSubfamArticulos As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTZensalix4"
@@ -2051,6 +3297,72 @@ Partial Public Class DsImportaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property AlbaCAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property DeptoArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeptoArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property FamArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFamArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroRapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioConIVAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecioConIVA
+            End Get
+        End Property
+
+        Public ReadOnly Property RapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaAlbaCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaAlbaC
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property SobreArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSobreArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property SubfamArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubfamArticulos
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2088,9 +3400,42 @@ Partial Public Class DsImportaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnAlbaCAlmacen = MyBase.Columns("AlbaCAlmacen")
+            Me.columnAlbaCProveedor = MyBase.Columns("AlbaCProveedor")
+            Me.columnDeptoArticulos = MyBase.Columns("DeptoArticulos")
+            Me.columnFamArticulos = MyBase.Columns("FamArticulos")
+            Me.columnFicheroRapport = MyBase.Columns("FicheroRapport")
+            Me.columnPrecioConIVA = MyBase.Columns("PrecioConIVA")
+            Me.columnRapport = MyBase.Columns("Rapport")
+            Me.columnRutaAlbaC = MyBase.Columns("RutaAlbaC")
+            Me.columnRutaArticulos = MyBase.Columns("RutaArticulos")
+            Me.columnSobreArticulos = MyBase.Columns("SobreArticulos")
+            Me.columnSubfamArticulos = MyBase.Columns("SubfamArticulos")
         End Sub
 
         Private Sub InitClass()
+            Me.columnAlbaCAlmacen = New Global.System.Data.DataColumn("AlbaCAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCAlmacen)
+            Me.columnAlbaCProveedor = New Global.System.Data.DataColumn("AlbaCProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCProveedor)
+            Me.columnDeptoArticulos = New Global.System.Data.DataColumn("DeptoArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeptoArticulos)
+            Me.columnFamArticulos = New Global.System.Data.DataColumn("FamArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFamArticulos)
+            Me.columnFicheroRapport = New Global.System.Data.DataColumn("FicheroRapport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroRapport)
+            Me.columnPrecioConIVA = New Global.System.Data.DataColumn("PrecioConIVA", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioConIVA)
+            Me.columnRapport = New Global.System.Data.DataColumn("Rapport", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRapport)
+            Me.columnRutaAlbaC = New Global.System.Data.DataColumn("RutaAlbaC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaAlbaC)
+            Me.columnRutaArticulos = New Global.System.Data.DataColumn("RutaArticulos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaArticulos)
+            Me.columnSobreArticulos = New Global.System.Data.DataColumn("SobreArticulos", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSobreArticulos)
+            Me.columnSubfamArticulos = New Global.System.Data.DataColumn("SubfamArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubfamArticulos)
         End Sub
 
         Public Function NewDTZensalix4Row() As DTZensalix4Row
@@ -2139,6 +3484,149 @@ Partial Public Class DsImportaciones
             MyBase.New(rb)
             Me.tableDTZensalix4 = CType(Me.Table,DTZensalix4DataTable)
         End Sub
+
+        Public Property AlbaCAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.AlbaCAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCAlmacen' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.AlbaCAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.AlbaCProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCProveedor' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.AlbaCProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property DeptoArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.DeptoArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DeptoArticulos' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.DeptoArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property FamArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.FamArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FamArticulos' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.FamArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroRapport() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.FicheroRapportColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroRapport' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.FicheroRapportColumn) = value
+            End Set
+        End Property
+
+        Public Property PrecioConIVA() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.PrecioConIVAColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioConIVA' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.PrecioConIVAColumn) = value
+            End Set
+        End Property
+
+        Public Property Rapport() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.RapportColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rapport' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.RapportColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaAlbaC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.RutaAlbaCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaAlbaC' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.RutaAlbaCColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaArticulos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.RutaArticulosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaArticulos' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.RutaArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property SobreArticulos() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.SobreArticulosColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreArticulos' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.SobreArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property SubfamArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix4.SubfamArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SubfamArticulos' in table 'DTZensalix4' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix4.SubfamArticulosColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class DTZensalix4RowChangeEvent
@@ -2170,6 +3658,40 @@ Partial Public Class DsImportaciones
     Partial Public Class DTGalnetor2DataTable
         Inherits Global.System.Data.TypedTableBase(Of DTGalnetor2Row)
 
+        Private columnFicheroArticulos As Global.System.Data.DataColumn
+
+        Private columnFicheroAlternativos As Global.System.Data.DataColumn
+
+        Private columnFicheroOfertas As Global.System.Data.DataColumn
+
+        Private columnFicheroAlbaC As Global.System.Data.DataColumn
+
+        Private columnFicheroRapport As Global.System.Data.DataColumn
+
+        Private columnArtFamilia As Global.System.Data.DataColumn
+
+        Private columnArtSubfamilia As Global.System.Data.DataColumn
+
+        Private columnArtDepartamento As Global.System.Data.DataColumn
+
+        Private columnAlbaCProveedor As Global.System.Data.DataColumn
+
+        Private columnAlbaCAlmacen As Global.System.Data.DataColumn
+
+        Private columnIvaSS As Global.System.Data.DataColumn
+
+        Private columnIvaR As Global.System.Data.DataColumn
+
+        Private columnIvaN As Global.System.Data.DataColumn
+
+        Private columnIvaE As Global.System.Data.DataColumn
+
+        Private columnIvaL As Global.System.Data.DataColumn
+
+        Private columnRapport As Global.System.Data.DataColumn
+
+        Private columnSobreArticulos As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTGalnetor2"
@@ -2193,6 +3715,108 @@ Partial Public Class DsImportaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property FicheroArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroAlternativosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroAlternativos
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroOfertasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroOfertas
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroAlbaCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroAlbaC
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroRapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtFamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtFamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtSubfamiliaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtSubfamilia
+            End Get
+        End Property
+
+        Public ReadOnly Property ArtDepartamentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArtDepartamento
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaSSColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaSS
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaRColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaR
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaNColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaN
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaEColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaE
+            End Get
+        End Property
+
+        Public ReadOnly Property IvaLColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnIvaL
+            End Get
+        End Property
+
+        Public ReadOnly Property RapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property SobreArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSobreArticulos
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2230,9 +3854,60 @@ Partial Public Class DsImportaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnFicheroArticulos = MyBase.Columns("FicheroArticulos")
+            Me.columnFicheroAlternativos = MyBase.Columns("FicheroAlternativos")
+            Me.columnFicheroOfertas = MyBase.Columns("FicheroOfertas")
+            Me.columnFicheroAlbaC = MyBase.Columns("FicheroAlbaC")
+            Me.columnFicheroRapport = MyBase.Columns("FicheroRapport")
+            Me.columnArtFamilia = MyBase.Columns("ArtFamilia")
+            Me.columnArtSubfamilia = MyBase.Columns("ArtSubfamilia")
+            Me.columnArtDepartamento = MyBase.Columns("ArtDepartamento")
+            Me.columnAlbaCProveedor = MyBase.Columns("AlbaCProveedor")
+            Me.columnAlbaCAlmacen = MyBase.Columns("AlbaCAlmacen")
+            Me.columnIvaSS = MyBase.Columns("IvaSS")
+            Me.columnIvaR = MyBase.Columns("IvaR")
+            Me.columnIvaN = MyBase.Columns("IvaN")
+            Me.columnIvaE = MyBase.Columns("IvaE")
+            Me.columnIvaL = MyBase.Columns("IvaL")
+            Me.columnRapport = MyBase.Columns("Rapport")
+            Me.columnSobreArticulos = MyBase.Columns("SobreArticulos")
         End Sub
 
         Private Sub InitClass()
+            Me.columnFicheroArticulos = New Global.System.Data.DataColumn("FicheroArticulos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroArticulos)
+            Me.columnFicheroAlternativos = New Global.System.Data.DataColumn("FicheroAlternativos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroAlternativos)
+            Me.columnFicheroOfertas = New Global.System.Data.DataColumn("FicheroOfertas", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroOfertas)
+            Me.columnFicheroAlbaC = New Global.System.Data.DataColumn("FicheroAlbaC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroAlbaC)
+            Me.columnFicheroRapport = New Global.System.Data.DataColumn("FicheroRapport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroRapport)
+            Me.columnArtFamilia = New Global.System.Data.DataColumn("ArtFamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtFamilia)
+            Me.columnArtSubfamilia = New Global.System.Data.DataColumn("ArtSubfamilia", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtSubfamilia)
+            Me.columnArtDepartamento = New Global.System.Data.DataColumn("ArtDepartamento", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArtDepartamento)
+            Me.columnAlbaCProveedor = New Global.System.Data.DataColumn("AlbaCProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCProveedor)
+            Me.columnAlbaCAlmacen = New Global.System.Data.DataColumn("AlbaCAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCAlmacen)
+            Me.columnIvaSS = New Global.System.Data.DataColumn("IvaSS", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaSS)
+            Me.columnIvaR = New Global.System.Data.DataColumn("IvaR", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaR)
+            Me.columnIvaN = New Global.System.Data.DataColumn("IvaN", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaN)
+            Me.columnIvaE = New Global.System.Data.DataColumn("IvaE", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaE)
+            Me.columnIvaL = New Global.System.Data.DataColumn("IvaL", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIvaL)
+            Me.columnRapport = New Global.System.Data.DataColumn("Rapport", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRapport)
+            Me.columnSobreArticulos = New Global.System.Data.DataColumn("SobreArticulos", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSobreArticulos)
         End Sub
 
         Public Function NewDTGalnetor2Row() As DTGalnetor2Row
@@ -2281,6 +3956,227 @@ Partial Public Class DsImportaciones
             MyBase.New(rb)
             Me.tableDTGalnetor2 = CType(Me.Table,DTGalnetor2DataTable)
         End Sub
+
+        Public Property FicheroArticulos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.FicheroArticulosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroArticulos' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.FicheroArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroAlternativos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.FicheroAlternativosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroAlternativos' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.FicheroAlternativosColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroOfertas() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.FicheroOfertasColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroOfertas' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.FicheroOfertasColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroAlbaC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.FicheroAlbaCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroAlbaC' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.FicheroAlbaCColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroRapport() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.FicheroRapportColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroRapport' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.FicheroRapportColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtFamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.ArtFamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtFamilia' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.ArtFamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtSubfamilia() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.ArtSubfamiliaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtSubfamilia' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.ArtSubfamiliaColumn) = value
+            End Set
+        End Property
+
+        Public Property ArtDepartamento() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.ArtDepartamentoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'ArtDepartamento' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.ArtDepartamentoColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.AlbaCProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCProveedor' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.AlbaCProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.AlbaCAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCAlmacen' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.AlbaCAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaSS() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.IvaSSColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaSS' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.IvaSSColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaR() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.IvaRColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaR' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.IvaRColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaN() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.IvaNColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaN' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.IvaNColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaE() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.IvaEColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaE' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.IvaEColumn) = value
+            End Set
+        End Property
+
+        Public Property IvaL() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.IvaLColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'IvaL' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.IvaLColumn) = value
+            End Set
+        End Property
+
+        Public Property Rapport() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.RapportColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rapport' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.RapportColumn) = value
+            End Set
+        End Property
+
+        Public Property SobreArticulos() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTGalnetor2.SobreArticulosColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreArticulos' in table 'DTGalnetor2' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTGalnetor2.SobreArticulosColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class DTGalnetor2RowChangeEvent
@@ -2312,6 +4208,28 @@ Partial Public Class DsImportaciones
     Partial Public Class DTZensalix5DataTable
         Inherits Global.System.Data.TypedTableBase(Of DTZensalix5Row)
 
+        Private columnAlbaCAlmacen As Global.System.Data.DataColumn
+
+        Private columnAlbaCProveedor As Global.System.Data.DataColumn
+
+        Private columnDeptoArticulos As Global.System.Data.DataColumn
+
+        Private columnFamArticulos As Global.System.Data.DataColumn
+
+        Private columnFicheroRapport As Global.System.Data.DataColumn
+
+        Private columnPrecioConIVA As Global.System.Data.DataColumn
+
+        Private columnRapport As Global.System.Data.DataColumn
+
+        Private columnRutaAlbaC As Global.System.Data.DataColumn
+
+        Private columnRutaArticulos As Global.System.Data.DataColumn
+
+        Private columnSobreArticulos As Global.System.Data.DataColumn
+
+        Private columnSubfamArticulos As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTZensalix5"
@@ -2335,6 +4253,72 @@ Partial Public Class DsImportaciones
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property AlbaCAlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property AlbaCProveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlbaCProveedor
+            End Get
+        End Property
+
+        Public ReadOnly Property DeptoArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDeptoArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property FamArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFamArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property FicheroRapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFicheroRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property PrecioConIVAColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPrecioConIVA
+            End Get
+        End Property
+
+        Public ReadOnly Property RapportColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRapport
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaAlbaCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaAlbaC
+            End Get
+        End Property
+
+        Public ReadOnly Property RutaArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnRutaArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property SobreArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSobreArticulos
+            End Get
+        End Property
+
+        Public ReadOnly Property SubfamArticulosColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSubfamArticulos
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -2372,9 +4356,42 @@ Partial Public Class DsImportaciones
         End Function
 
         Friend Sub InitVars()
+            Me.columnAlbaCAlmacen = MyBase.Columns("AlbaCAlmacen")
+            Me.columnAlbaCProveedor = MyBase.Columns("AlbaCProveedor")
+            Me.columnDeptoArticulos = MyBase.Columns("DeptoArticulos")
+            Me.columnFamArticulos = MyBase.Columns("FamArticulos")
+            Me.columnFicheroRapport = MyBase.Columns("FicheroRapport")
+            Me.columnPrecioConIVA = MyBase.Columns("PrecioConIVA")
+            Me.columnRapport = MyBase.Columns("Rapport")
+            Me.columnRutaAlbaC = MyBase.Columns("RutaAlbaC")
+            Me.columnRutaArticulos = MyBase.Columns("RutaArticulos")
+            Me.columnSobreArticulos = MyBase.Columns("SobreArticulos")
+            Me.columnSubfamArticulos = MyBase.Columns("SubfamArticulos")
         End Sub
 
         Private Sub InitClass()
+            Me.columnAlbaCAlmacen = New Global.System.Data.DataColumn("AlbaCAlmacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCAlmacen)
+            Me.columnAlbaCProveedor = New Global.System.Data.DataColumn("AlbaCProveedor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlbaCProveedor)
+            Me.columnDeptoArticulos = New Global.System.Data.DataColumn("DeptoArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDeptoArticulos)
+            Me.columnFamArticulos = New Global.System.Data.DataColumn("FamArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFamArticulos)
+            Me.columnFicheroRapport = New Global.System.Data.DataColumn("FicheroRapport", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFicheroRapport)
+            Me.columnPrecioConIVA = New Global.System.Data.DataColumn("PrecioConIVA", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPrecioConIVA)
+            Me.columnRapport = New Global.System.Data.DataColumn("Rapport", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRapport)
+            Me.columnRutaAlbaC = New Global.System.Data.DataColumn("RutaAlbaC", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaAlbaC)
+            Me.columnRutaArticulos = New Global.System.Data.DataColumn("RutaArticulos", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnRutaArticulos)
+            Me.columnSobreArticulos = New Global.System.Data.DataColumn("SobreArticulos", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSobreArticulos)
+            Me.columnSubfamArticulos = New Global.System.Data.DataColumn("SubfamArticulos", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSubfamArticulos)
         End Sub
 
         Public Function NewDTZensalix5Row() As DTZensalix5Row
@@ -2423,6 +4440,149 @@ Partial Public Class DsImportaciones
             MyBase.New(rb)
             Me.tableDTZensalix5 = CType(Me.Table,DTZensalix5DataTable)
         End Sub
+
+        Public Property AlbaCAlmacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.AlbaCAlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCAlmacen' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.AlbaCAlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property AlbaCProveedor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.AlbaCProveedorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'AlbaCProveedor' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.AlbaCProveedorColumn) = value
+            End Set
+        End Property
+
+        Public Property DeptoArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.DeptoArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'DeptoArticulos' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.DeptoArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property FamArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.FamArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FamArticulos' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.FamArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property FicheroRapport() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.FicheroRapportColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FicheroRapport' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.FicheroRapportColumn) = value
+            End Set
+        End Property
+
+        Public Property PrecioConIVA() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.PrecioConIVAColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PrecioConIVA' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.PrecioConIVAColumn) = value
+            End Set
+        End Property
+
+        Public Property Rapport() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.RapportColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Rapport' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.RapportColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaAlbaC() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.RutaAlbaCColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaAlbaC' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.RutaAlbaCColumn) = value
+            End Set
+        End Property
+
+        Public Property RutaArticulos() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.RutaArticulosColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'RutaArticulos' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.RutaArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property SobreArticulos() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.SobreArticulosColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SobreArticulos' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.SobreArticulosColumn) = value
+            End Set
+        End Property
+
+        Public Property SubfamArticulos() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTZensalix5.SubfamArticulosColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'SubfamArticulos' in table 'DTZensalix5' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTZensalix5.SubfamArticulosColumn) = value
+            End Set
+        End Property
     End Class
 
     Public Class DTZensalix5RowChangeEvent
