@@ -35,18 +35,18 @@ Partial Public Class ArticleListBuilder
 
     If pPerfil > 0 Then
       Dim lResultadoPerfil As IResultSet(Of ArticlesProfileSet.ArticlesStatus, ProfileArticlesData) = Me.mProfileService.SearchProfileArticles(pPerfil, pGrupo, pSubgrupo, pDesde, pHasta, pCadenaBusqueda, pTipoBusqueda, pFiltroActivos, pPagina, pRegistrosPorPagina, pCampoOrdenacion, pTipoOrden, pCodigoAlmacen, pIncluirSinStock, pIncluirSinPrecio, pTipoPrecio, pFecha)
-      Dim lEstadoPerfil As ArticlesProfileSet.ArticlesStatus = lResultadoPerfil.__n56b1b445ab45c1c1c7dfb72f()
+      Dim lEstadoPerfil As ArticlesProfileSet.ArticlesStatus = lResultadoPerfil.GetStatus()
       If lEstadoPerfil <> ArticlesProfileSet.ArticlesStatus.Ok Then
         Return New ArticleListSet(lEstadoPerfil)
       End If
-      Dim lDatosPerfil As ProfileArticlesData = lResultadoPerfil.__n131650c50f7f051204527ec2()
+      Dim lDatosPerfil As ProfileArticlesData = lResultadoPerfil.GetData()
       ' The second search gets only the codes from the profile page, so it cannot widen the page.
       Dim lResultadoArticulos As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult) = Me.mSynchronizer.lkz((From lArt As ExportProfileArticlesDataType In lDatosPerfil.bemx Select lArt.ArtCode), pFiltroWeb)
-      Dim lEstadoArticulos As FilteredCommand.FilteredCommandStep = lResultadoArticulos.__n56b1b445ab45c1c1c7dfb72f()
+      Dim lEstadoArticulos As FilteredCommand.FilteredCommandStep = lResultadoArticulos.GetStatus()
       If lEstadoArticulos <> FilteredCommand.FilteredCommandStep.Ok Then
         Return New ArticleListSet(lEstadoArticulos)
       End If
-      lArticulos = lResultadoArticulos.__n131650c50f7f051204527ec2().bdjl.ToList()
+      lArticulos = lResultadoArticulos.GetData().bdjl.ToList()
       ' Profile data is copied by matching ArtCode; a profile article missing from the second
       ' result is skipped without error.
       For Each lArticuloPerfil As InternalProfileArticlesDataType In lDatosPerfil.bemx
@@ -55,14 +55,14 @@ Partial Public Class ArticleListBuilder
           Me.mOrderMapper.CopyProfileArticleToList(lArticuloPerfil, lArticulos(lIndice))
         End If
       Next
-      lTotalRegistros = lResultadoPerfil.__n131650c50f7f051204527ec2().bemy
+      lTotalRegistros = lResultadoPerfil.GetData().bemy
     Else
       Dim lResultado As IResultSet(Of FilteredCommand.FilteredCommandStep, ArticleListResult) = Me.mSynchronizer.lkz(pGrupo, pSubgrupo, pDesde, pHasta, pCadenaBusqueda, pTipoBusqueda, pFiltroActivos, pPagina, pRegistrosPorPagina, pCampoOrdenacion, pTipoOrden, pFiltroWeb, pCodigoAlmacen, pIncluirSinStock, pIncluirSinPrecio, pTipoPrecio, pFecha)
-      Dim lEstado As FilteredCommand.FilteredCommandStep = lResultado.__n56b1b445ab45c1c1c7dfb72f()
+      Dim lEstado As FilteredCommand.FilteredCommandStep = lResultado.GetStatus()
       If lEstado <> FilteredCommand.FilteredCommandStep.Ok Then
         Return New ArticleListSet(lEstado)
       End If
-      Dim lDatos As ArticleListResult = lResultado.__n131650c50f7f051204527ec2()
+      Dim lDatos As ArticleListResult = lResultado.GetData()
       lArticulos = lDatos.bdjl.ToList()
       lTotalRegistros = lDatos.bdjm
     End If
@@ -139,15 +139,15 @@ Partial Public Class ArticleListBuilder
         If lArticulo.Is_SAC_Article Then
           lArticuloEcommerce.SAC_PricesTable = New List(Of SAC_DimensionInfo_PriceRow)
           Dim lResultadoSac As IResultSet(Of ItemSacSet.ItemSacStatus, ItemSacData) = Me.mReceiptBuilder.lkr(lArticuloEcommerce.ArtCode)
-          If lResultadoSac.__n56b1b445ab45c1c1c7dfb72f() = ItemSacSet.ItemSacStatus.Ok Then
-            lArticuloEcommerce.SAC_Dimensions = lResultadoSac.__n131650c50f7f051204527ec2().benk
+          If lResultadoSac.GetStatus() = ItemSacSet.ItemSacStatus.Ok Then
+            lArticuloEcommerce.SAC_Dimensions = lResultadoSac.GetData().benk
           Else
             ' A disabled SAC article is left out of the result. NotFound goes on with no
             ' dimensions. Any other status aborts the whole list.
-            If lResultadoSac.__n56b1b445ab45c1c1c7dfb72f() = ItemSacSet.ItemSacStatus.Disabled Then
+            If lResultadoSac.GetStatus() = ItemSacSet.ItemSacStatus.Disabled Then
               Continue For
             End If
-            If lResultadoSac.__n56b1b445ab45c1c1c7dfb72f() <> ItemSacSet.ItemSacStatus.NotFound Then
+            If lResultadoSac.GetStatus() <> ItemSacSet.ItemSacStatus.NotFound Then
               Return New ArticleListSet(ArticleListSet.ArticleKind.SacError)
             End If
             lArticuloEcommerce.SAC_Dimensions = New List(Of SAC_DimensionInfo)
@@ -155,7 +155,7 @@ Partial Public Class ArticleListBuilder
 
           ' Only dimensions that have values count. Example: 2 sizes and 3 colours give 6 calls to
           ' loi, with 0 for the unused third id.
-          Dim lDimensiones As List(Of SAC_DimensionInfo) = lResultadoSac.__n131650c50f7f051204527ec2().benk.Where(Function(lDimension) lDimension.Values.Count > 0).ToList()
+          Dim lDimensiones As List(Of SAC_DimensionInfo) = lResultadoSac.GetData().benk.Where(Function(lDimension) lDimension.Values.Count > 0).ToList()
           If lDimensiones.Count = 0 OrElse lDimensiones(0) Is Nothing Then
             Continue For
           End If
