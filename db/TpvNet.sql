@@ -771,6 +771,25 @@ CREATE TABLE [dbo].[Articulos] (
 )
 GO
 
+CREATE TABLE [dbo].[Articulos_Alergias] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Alergia] decimal(5, 0) NULL,
+    CONSTRAINT [PK_Articulos_Alergias] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Articulos_Alternativos] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Alternativo] varchar(255) NULL,
+    [Codigo_Proveedor] decimal(6, 0) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Tipo] decimal(1, 0) NULL,
+    CONSTRAINT [PK_Articulos_Alternativos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Articulos_CartaElectronica_Cabecera] (
     [Articulo] decimal(13, 0) NOT NULL,
     [Ruta_Grafico] varchar(255) NULL,
@@ -1067,6 +1086,14 @@ CREATE TABLE [dbo].[Articulos_Perfil] (
 )
 GO
 
+CREATE TABLE [dbo].[Articulos_PerfilSuplementos] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_PerfilSuplementos] decimal(5, 0) NULL,
+    CONSTRAINT [PK_Articulos_PerfilSuplementos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Articulos_PreciosPactados] (
     [Codigo] decimal(13, 0) NOT NULL,
     [Numero] decimal(2, 0) NOT NULL,
@@ -1145,6 +1172,16 @@ CREATE TABLE [dbo].[Articulos_TyC] (
     [CodigoAlternativo] varchar(255) NULL,
     [CodigoAlternativoBDP] int NULL,
     CONSTRAINT [PK_Articulos_TyC] PRIMARY KEY ([Articulo], [D1], [D2], [D3])
+)
+GO
+
+CREATE TABLE [dbo].[Articulos_TyC_Definicion] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [NumD] decimal(1, 0) NOT NULL,
+    [IdLinea] decimal(5, 0) NOT NULL,
+    [Posicion_Visual] decimal(5, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Articulos_TyC_Definicion] PRIMARY KEY ([Codigo], [NumD], [IdLinea])
 )
 GO
 
@@ -1447,6 +1484,22 @@ CREATE TABLE [dbo].[Camareros_ExtrasControlPresencia] (
     [CampoNumerico] decimal(18, 0) NULL,
     [CampoString] varchar(255) NULL,
     CONSTRAINT [PK_Camareros_ExtrasControlPresencia] PRIMARY KEY ([Camarero], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[CambiosIVA_Lineas] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Nlinea] decimal(5, 0) NOT NULL,
+    [Codigo_Iva] decimal(3, 0) NULL,
+    [Iva] decimal(5, 2) NULL,
+    [Recargo] decimal(5, 2) NULL,
+    [Codigo_IvaNuevo] decimal(3, 0) NULL,
+    [IvaNuevo] decimal(5, 2) NULL,
+    [RecargoNuevo] decimal(5, 2) NULL,
+    [Aumento] decimal(5, 2) NULL,
+    [Redondear] decimal(14, 5) NULL,
+    [PorExceso] bit NULL,
+    CONSTRAINT [PK_CambiosIVA_Lineas] PRIMARY KEY ([Codigo], [Nlinea])
 )
 GO
 
@@ -4917,6 +4970,16 @@ CREATE TABLE [dbo].[Informes_Automaticos] (
 )
 GO
 
+CREATE TABLE [dbo].[Iva] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Iva] decimal(5, 2) NULL,
+    [Recargo] decimal(5, 2) NULL,
+    [ExternalId] varchar(255) NULL,
+    [ExencionIVA] decimal(2, 0) NULL,
+    CONSTRAINT [PK_Iva] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Jalsavelnda_Mensajes] (
     [Codigo_Terminal] int NOT NULL,
     [Tipo] int NOT NULL,
@@ -5061,6 +5124,15 @@ CREATE TABLE [dbo].[Lotes_Traspasos_Lineas] (
     [Fecha_Trasp_Comunicaciones] datetime NULL,
     [Uds_Lote_Trazabilidad] decimal(14, 5) NULL,
     CONSTRAINT [PK_Lotes_Traspasos_Lineas] PRIMARY KEY ([Fecha], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[MaxiPantalla_Cabecera] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Ancho] decimal(3, 0) NULL,
+    [Tipo_Visualizacion] decimal(1, 0) NULL,
+    CONSTRAINT [PK_MaxiPantalla_Cabecera] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -5933,6 +6005,41 @@ CREATE TABLE [dbo].[Perfil_Listados_Lineas] (
     [Descripcion] varchar(255) NULL,
     [ID_Listado] decimal(5, 0) NULL,
     CONSTRAINT [PK_Perfil_Listados_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_Suplementos_Cabecera] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Descripcion_SyleNex] varchar(255) NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_Suplementos_Idiomas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Idioma] decimal(3, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Idiomas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_Suplementos_Lineas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NULL,
+    [Suplemento_Incluido] bit NULL,
+    [SumarPrecioAlAnyadir] bit NULL,
+    [RestarPrecioAlQuitar] bit NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Perfiles_Terminal] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Perfiles_Terminal] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -7491,6 +7598,14 @@ CREATE TABLE [dbo].[SubLineasAlbaran] (
     [Weblink] bit NULL,
     [Codigo_Iva] decimal(18, 2) NULL,
     CONSTRAINT [PK_SubLineasAlbaran] PRIMARY KEY ([Serie], [Numero], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Tarifas] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Observaciones] varchar(255) NULL,
+    CONSTRAINT [PK_Tarifas] PRIMARY KEY ([Codigo])
 )
 GO
 

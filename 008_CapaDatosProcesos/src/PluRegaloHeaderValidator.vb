@@ -3,6 +3,26 @@ Imports Traducs.Traducs
 
 Partial Public Class PluRegaloHeaderValidator
     Inherits CapaUtil.zMantenimiento
+
+    ' Typed view of the Jalterix settings row held (Config_Jalterix).
+    Public PromoSettings As CapaDatos.DsJalterix.Config_JalterixRow
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos.DsJalterix.Config_JalterixDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        PromoSettings = dr
+    End Sub
+
+    ''' <summary>
+    ''' A gift PLU is a lot number followed by one serial digit: 99999912 is lot 9999991, serial 2.
+    ''' </summary>
+    Private Shared Sub SepararLoteDeNumSerie(ByVal pPlu As Decimal, ByRef pLote As Decimal, ByRef pNumSerie As Decimal)
+        pLote = Decimal.Truncate(pPlu / 10)
+        pNumSerie = pPlu - pLote * 10
+    End Sub
     ''' <summary>
     ''' Sets pMensaje only when a check fails and leaves it unchanged otherwise. Each block matches
     ''' a different column name, so at most one block runs per call. Every gift slot reads its value
@@ -15,9 +35,9 @@ Partial Public Class PluRegaloHeaderValidator
         ' The ElseIf means that when both conditions hold, only the retail-agreement message is
         ' set.
         If Columna.ColumnName = "ActivarJalterix" AndAlso PromoSettings.ActivarJalterix Then
-            If ArticuloMantenimiento.EsAcuerdoRetail() Then
+            If AppConfiguration.EsAcuerdoRetail() Then
                 pMensaje = [Traduc](14125)
-            ElseIf ArticuloMantenimiento.EsTiendaJalterix() Then
+            ElseIf AppConfiguration.EsTiendaJalterix() Then
                 pMensaje = [Traduc](14126)
             End If
         End If
@@ -31,7 +51,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14128), 9999991D, 99999910D)
             Else
                 nValor = PromoSettings.PluRegalo1
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo2" AndAlso PromoSettings.PluRegalo2 > 0 Then
@@ -41,7 +61,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999992D)
             Else
                 nValor = PromoSettings.PluRegalo2
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo3" AndAlso PromoSettings.PluRegalo3 > 0 Then
@@ -50,7 +70,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999993D)
             Else
                 nValor = PromoSettings.PluRegalo3
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo4" AndAlso PromoSettings.PluRegalo4 > 0 Then
@@ -59,7 +79,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999994D)
             Else
                 nValor = PromoSettings.PluRegalo4
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo5" AndAlso PromoSettings.PluRegalo5 > 0 Then
@@ -68,7 +88,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999995D)
             Else
                 nValor = PromoSettings.PluRegalo5
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo6" AndAlso PromoSettings.PluRegalo6 > 0 Then
@@ -77,7 +97,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999996D)
             Else
                 nValor = PromoSettings.PluRegalo6
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo7" AndAlso PromoSettings.PluRegalo7 > 0 Then
@@ -86,7 +106,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999997D)
             Else
                 nValor = PromoSettings.PluRegalo7
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo8" AndAlso PromoSettings.PluRegalo8 > 0 Then
@@ -95,7 +115,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999998D)
             Else
                 nValor = PromoSettings.PluRegalo8
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo9" AndAlso PromoSettings.PluRegalo9 > 0 Then
@@ -104,7 +124,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 9999999D)
             Else
                 nValor = PromoSettings.PluRegalo9
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
         If Columna.ColumnName = "PluRegalo10" AndAlso PromoSettings.PluRegalo10 > 0 Then
@@ -115,7 +135,7 @@ Partial Public Class PluRegaloHeaderValidator
                 pMensaje = [String].Format([Traduc](14127), 99999910D)
             Else
                 nValor = PromoSettings.PluRegalo10
-                If Not ArticuloMantenimiento.EsNumerico(nValor.ToString()) Then pMensaje = [Traduc](8252)
+                If Not CapaUtil.zRutinas.IsNumericoPuro(nValor.ToString()) Then pMensaje = [Traduc](8252)
             End If
         End If
     End Sub

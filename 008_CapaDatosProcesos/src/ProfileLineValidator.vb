@@ -4,6 +4,76 @@ Imports Traducs.Traducs
 
 Partial Public Class ProfileLineValidator
     Inherits zMantenimiento
+
+    ' Typed views: the profile header (Perfiles_Terminal) and the current row of each line table,
+    ' 1 department lines, 2 article lines, 3 subdepartment lines.
+    Public Perfiles_Perfiles As DsPerfilesArticulos.Perfiles_TerminalRow
+    Public Departamentos_Perfiles As DsPerfilesArticulos.Departamentos_PerfilesRow
+    Public Articulos_Perfil As DsPerfilesArticulos.Articulos_PerfilRow
+    Public DtDepartAsociados_PA As DsPerfilesArticulos.DepartamentosAsociados_PerfilesRow
+
+    ''' <summary>
+    ''' Department the article lines being entered belong to; 0 accepts an article of any
+    ''' department.
+    ''' </summary>
+    Public nDptoPerfil As Decimal
+
+    ''' <summary>
+    ''' pLineas links the three line tables to the profile header.
+    ''' </summary>
+    Public Sub New(ByVal pLineas As Boolean)
+        MyBase.New(0)
+        EnlaceCabecera(New DsPerfilesArticulos.Perfiles_TerminalDataTable)
+        If pLineas Then
+            EnlaceLineas(1, New DsPerfilesArticulos.Departamentos_PerfilesDataTable)
+            EnlaceLineas(2, New DsPerfilesArticulos.Articulos_PerfilDataTable)
+            EnlaceLineas(3, New DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Brings the profile's line for the article up to date with the article's sale settings. With
+    ''' pNuevo a profile that lacks the article gets a new line for it, placed last.
+    ''' </summary>
+    Public Sub CopiarDatosArticulo(ByVal pArticulo As DsArticulos.ArticulosRow, Optional ByVal pNuevo As Boolean = False)
+        Dim fLinea As DsPerfilesArticulos.Articulos_PerfilRow = Nothing
+        Dim fMaxLinea As Decimal = 0
+        Dim fMaxPosicion As Decimal = 0
+        For Each fFila As DsPerfilesArticulos.Articulos_PerfilRow In Lin(2).Select()
+            If fFila.Cod_Articulo = pArticulo.Codigo Then fLinea = fFila
+            If fFila.Linea > fMaxLinea Then fMaxLinea = fFila.Linea
+            If Not fFila.IsNull("Posicion_Pantalla") AndAlso fFila.Posicion_Pantalla > fMaxPosicion Then fMaxPosicion = fFila.Posicion_Pantalla
+        Next
+        If fLinea Is Nothing Then
+            If Not pNuevo Then Exit Sub
+            fLinea = CType(Lin(2).NewRow(), DsPerfilesArticulos.Articulos_PerfilRow)
+            fLinea.Perfil = Perfiles_Perfiles.Codigo
+            fLinea.Linea = fMaxLinea + 1
+            fLinea.Posicion_Pantalla = fMaxPosicion + 1
+            fLinea.Cod_Articulo = pArticulo.Codigo
+            Lin(2).Rows.Add(fLinea)
+        End If
+        ActuaArticuloPerfil(fLinea, pArticulo)
+    End Sub
+
+    ''' <summary>
+    ''' Takes the article's lines out of the profile.
+    ''' </summary>
+    Public Sub BorrarArticulo(ByVal pCodigo As Decimal)
+        For Each fFila As DsPerfilesArticulos.Articulos_PerfilRow In Lin(2).Select()
+            If fFila.Cod_Articulo = pCodigo Then fFila.Delete()
+        Next
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        Perfiles_Perfiles = dr
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoLineas(ByVal nTabla As Integer, ByRef dr As DataRow)
+        If nTabla = 1 Then Departamentos_Perfiles = dr
+        If nTabla = 2 Then Articulos_Perfil = dr
+        If nTabla = 3 Then DtDepartAsociados_PA = dr
+    End Sub
     ''' <summary>
     ''' Validates one edited column of a profile line and reports a rejection by setting MsgError.
     ''' An empty MsgError means the value is accepted. NumLin selects the table: 1 is department
@@ -122,12 +192,12 @@ Partial Public Class ProfileLineValidator
                     ' sets the message and clears Descripcion. If nDptoPerfil is zero or less,
                     ' neither branch runs, so no error is raised and no article settings are
                     ' copied.
-                    If nDptoPerfil > 0 And DtArti.Articulos.Cod_Depto_Venta = nDptoPerfil Then
-                        If DtArti.Articulos.Es_Articulo_Vendible_TPV Then
-                            If Not DtArti.Articulos.Articulo_Inactivo Then
+                    If nDptoPerfil > 0 And DtArti.Article.Cod_Depto_Venta = nDptoPerfil Then
+                        If DtArti.Article.Es_Articulo_Vendible_TPV Then
+                            If Not DtArti.Article.Articulo_Inactivo Then
                                 ' Only an article that passes all three checks has its settings
                                 ' copied onto the profile line.
-                                Call ActuaArticuloPerfil(Articulos_Perfil, DtArti.Articulos)
+                                Call ActuaArticuloPerfil(Articulos_Perfil, DtArti.Article)
                             Else
                                 ' Descripcion is cleared on every rejection so the line does not
                                 ' keep the text of a previously accepted article.

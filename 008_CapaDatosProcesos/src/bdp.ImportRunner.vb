@@ -51,7 +51,7 @@ Partial Public Class ImportRunner
         '' INICIALLIZEM ELS CODIS DE IVA
         ''////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         ''////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
-        Dim vDsIvas As New VatDataSet.IvaDataTable
+        Dim vDsIvas As New DsIva.IvaDataTable
         Dim vArticle As New ArticuloMantenimiento(False, False, True, False, False, False, False, False, False, False, False)
         Dim objImpCodAlternativo As New ArticuloMantenimiento(False, False, True, False, True, False, False, False, False, False, False)
         Dim vDsAlAl As New DsArticulos.Articulos_AlternativosDataTable
@@ -62,7 +62,7 @@ Partial Public Class ImportRunner
         ' rate. The For Each with Exit For keeps the first matching row, or leaves Nothing when
         ' none matches.
         vTaula.Fill(vDsIvas, "*", "Iva", "", "Codigo", False, True, "")
-        Dim vRowIva As VatDataSet.IvaRow
+        Dim vRowIva As DsIva.IvaRow
         Dim vFiltre = "Iva='" & pCodigoIVASuperReducido & "'"
         vRowIva = Nothing
         For Each vRowIva In vDsIvas.Select(vFiltre)
@@ -239,9 +239,9 @@ Partial Public Class ImportRunner
                             ' PrecioConIVA selects field 4, the VAT-inclusive price. Otherwise
                             ' field 3 is used.
                             If vPreuAmbIVA = False Then
-                                vPreu = CDecBdp(vComponents(3), 0)
+                                vPreu = zDecimales.CDecRenverel(vComponents(3), 0)
                             Else
-                                vPreu = CDecBdp(vComponents(4), 0)
+                                vPreu = zDecimales.CDecRenverel(vComponents(4), 0)
                             End If
                             ' Afegim el preu al sistema.
                             If vDicPreus.ContainsKey(vCodiArticle) = True Then
@@ -318,12 +318,12 @@ Partial Public Class ImportRunner
                                             Exit For
                                         Next
                                         If vEquivalenciaFamilia > 0 Then
-                                            vArticle.Cabecera.CodFamilia = vEquivalenciaFamilia
+                                            vArticle.Article.CodFamilia = vEquivalenciaFamilia
                                         Else
-                                            vArticle.Cabecera.CodFamilia = vFamilia
+                                            vArticle.Article.CodFamilia = vFamilia
                                         End If
-                                        vArticle.Cabecera.CodSubfamilia = vSubFamilia
-                                        vArticle.Cabecera.Cod_Depto_Venta = vDepartamento
+                                        vArticle.Article.CodSubfamilia = vSubFamilia
+                                        vArticle.Article.Cod_Depto_Venta = vDepartamento
 
                                         Dim vDescri As String = vComponents(3).Trim
                                         ' The description is cut to 40 characters. A 52-character
@@ -331,7 +331,7 @@ Partial Public Class ImportRunner
                                         If vDescri.Length > 40 Then
                                             vDescri = vDescri.Substring(0, 40)
                                         End If
-                                        vArticle.Cabecera.Descripcion = vDescri
+                                        vArticle.Article.Descripcion = vDescri
                                         ' Field 1 letter to VAT: A is super-reduced, M is reduced,
                                         ' B is general.
                                         If vComponents(1) = "A" Then
@@ -343,8 +343,8 @@ Partial Public Class ImportRunner
                                         If vComponents(1) = "B" Then
                                             vCodigoIvaArticulo = vCodigoIvaGeneral
                                         End If
-                                        vArticle.Cabecera.Cod_IVA_Compra = vCodigoIvaArticulo
-                                        vArticle.Cabecera.Codigo_IVA_Venta = vCodigoIvaArticulo
+                                        vArticle.Article.Cod_IVA_Compra = vCodigoIvaArticulo
+                                        vArticle.Article.Codigo_IVA_Venta = vCodigoIvaArticulo
 
                                         ' With no price from the first pass the article is left
                                         ' unchanged. Continue For moves to the next line of the
@@ -359,16 +359,16 @@ Partial Public Class ImportRunner
                                             Continue For
                                         End If
                                         ' All five sale prices get the same value.
-                                        vArticle.Cabecera.PVP1 = vPreu
-                                        vArticle.Cabecera.PVP2 = vPreu
-                                        vArticle.Cabecera.PVP3 = vPreu
-                                        vArticle.Cabecera.PVP4 = vPreu
-                                        vArticle.Cabecera.PVP5 = vPreu
-                                        vArticle.Cabecera.Es_Inventariable = True
+                                        vArticle.Article.PVP1 = vPreu
+                                        vArticle.Article.PVP2 = vPreu
+                                        vArticle.Article.PVP3 = vPreu
+                                        vArticle.Article.PVP4 = vPreu
+                                        vArticle.Article.PVP5 = vPreu
+                                        vArticle.Article.Es_Inventariable = True
 
-                                        vArticle.Cabecera.Descripcion_Ticket = vComponents(44)
-                                        vArticle.Cabecera.Descripcion_Display = vComponents(44)
-                                        vArticle.Cabecera.Descripcion_Cocina = vComponents(44)
+                                        vArticle.Article.Descripcion_Ticket = vComponents(44)
+                                        vArticle.Article.Descripcion_Display = vComponents(44)
+                                        vArticle.Article.Descripcion_Cocina = vComponents(44)
 
                                         vArticle.RellenaNulosCabecera()
                                         Dim vMiss As String = vArticle.ListaErroresValidacion
@@ -417,18 +417,18 @@ Partial Public Class ImportRunner
                                         Exit For
                                     Next
                                     If vEquivalenciaFamilia > 0 Then
-                                        vArticle.Cabecera.CodFamilia = vEquivalenciaFamilia
+                                        vArticle.Article.CodFamilia = vEquivalenciaFamilia
                                     Else
-                                        vArticle.Cabecera.CodFamilia = vFamilia
+                                        vArticle.Article.CodFamilia = vFamilia
                                     End If
-                                    vArticle.Cabecera.CodSubfamilia = vSubFamilia
-                                    vArticle.Cabecera.Cod_Depto_Venta = vDepartamento
+                                    vArticle.Article.CodSubfamilia = vSubFamilia
+                                    vArticle.Article.Cod_Depto_Venta = vDepartamento
 
                                     Dim vDesc As String = vComponents(3).Trim
                                     If vDesc.Length > 40 Then
                                         vDesc = vDesc.Substring(0, 40)
                                     End If
-                                    vArticle.Cabecera.Descripcion = vDesc
+                                    vArticle.Article.Descripcion = vDesc
                                     If vComponents(1) = "A" Then
                                         vCodigoIvaArticulo = vCodigoIvaSuperReducido
                                     End If
@@ -438,19 +438,19 @@ Partial Public Class ImportRunner
                                     If vComponents(1) = "B" Then
                                         vCodigoIvaArticulo = vCodigoIvaGeneral
                                     End If
-                                    vArticle.Cabecera.Cod_IVA_Compra = vCodigoIvaArticulo
-                                    vArticle.Cabecera.Codigo_IVA_Venta = vCodigoIvaArticulo
+                                    vArticle.Article.Cod_IVA_Compra = vCodigoIvaArticulo
+                                    vArticle.Article.Codigo_IVA_Venta = vCodigoIvaArticulo
 
-                                    vArticle.Cabecera.PVP1 = vPreu
-                                    vArticle.Cabecera.PVP2 = vPreu
-                                    vArticle.Cabecera.PVP3 = vPreu
-                                    vArticle.Cabecera.PVP4 = vPreu
-                                    vArticle.Cabecera.PVP5 = vPreu
-                                    vArticle.Cabecera.Es_Inventariable = True
+                                    vArticle.Article.PVP1 = vPreu
+                                    vArticle.Article.PVP2 = vPreu
+                                    vArticle.Article.PVP3 = vPreu
+                                    vArticle.Article.PVP4 = vPreu
+                                    vArticle.Article.PVP5 = vPreu
+                                    vArticle.Article.Es_Inventariable = True
 
-                                    vArticle.Cabecera.Descripcion_Ticket = vComponents(44)
-                                    vArticle.Cabecera.Descripcion_Display = vComponents(44)
-                                    vArticle.Cabecera.Descripcion_Cocina = vComponents(44)
+                                    vArticle.Article.Descripcion_Ticket = vComponents(44)
+                                    vArticle.Article.Descripcion_Display = vComponents(44)
+                                    vArticle.Article.Descripcion_Cocina = vComponents(44)
 
                                     vArticle.RellenaNulosCabecera()
                                     Dim vMiss As String = vArticle.ListaErroresValidacion
@@ -638,7 +638,7 @@ Partial Public Class ImportRunner
         If My.Computer.FileSystem.DirectoryExists(vDirectory) = False Then Exit Sub
 
         Dim vTaula As New zTableAdapter
-        Dim vDsIvas As New VatDataSet.IvaDataTable
+        Dim vDsIvas As New DsIva.IvaDataTable
         ' objNumAlbC is used only to obtain new note numbers. objImpAlbC holds the note being
         ' built.
         Dim objImpAlbC As New PriceUpdater2(True, False)
@@ -681,7 +681,7 @@ Partial Public Class ImportRunner
         ''////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         ''////////////////////////////////////////////////////////////////////////////////////////////////////////////////////
         vTaula.Fill(vDsIvas, "*", "Iva", "", "Codigo", False, True, "")
-        Dim vRowIva As VatDataSet.IvaRow
+        Dim vRowIva As DsIva.IvaRow
         Dim vFiltre As String
         Dim vCodigoIvaSuperReducido As Decimal
         Dim vPorIvaSuperReducido As Decimal
@@ -793,7 +793,7 @@ Partial Public Class ImportRunner
                     Select Case vComponents(0)
                         Case "CAB"
                             If vComponents.GetUpperBound(0) >= vIndexMinCab Then
-                                If IsValidDate(vComponents(2)) = False Then
+                                If ArticleImporter2.EsFechaValida(vComponents(2)) = False Then
                                     vObsolete = True
                                     If vRapport Then
                                         vErrores &= String.Format("LA FECHA DEL ALBARÁN DE COMPRA: {0} ES INCORRECTA >>> {1}", vComponents(2), vCvsBufer) & vbCrLf
@@ -802,7 +802,7 @@ Partial Public Class ImportRunner
                                     ' nothing is saved, but the file is still renamed.
                                     Exit For
                                 End If
-                                Dim vFechaBuff As Date = ParseDate(vComponents(2))
+                                Dim vFechaBuff As Date = ArticleImporter2.ConvertirFecha(vComponents(2))
                                 ' De moment, no trataré els albaranes de rectificación
                                 If vComponents(4) <> "D" Then
                                     vObsolete = True
@@ -814,7 +814,7 @@ Partial Public Class ImportRunner
 
                                 ' A result of 0 means no number could be taken for this series,
                                 ' and the file is then dropped.
-                                Dim vAlbaranNuevoID As Decimal = objNumAlbC.CogerNumero(pSerie, "")
+                                Dim vAlbaranNuevoID As Decimal = objNumAlbC.SiguienteNumero(pSerie, "")
                                 If vAlbaranNuevoID = 0 Then
                                     If vRapport Then
                                         vErrores &= String.Format("IMPOSIBLE CREAR EL ALBARÁN DE COMPRA {0}: NO ES POSIBLE PUES O SE HA LLEGADO AL LÍMITE O SE SOBREESCRIBIRÍAN ALBARANES >>> {1}", vItem, vCvsBufer) & vbCrLf
@@ -886,14 +886,14 @@ Partial Public Class ImportRunner
                                     Continue For
                                 End If
 
-                                If vArticulo.Cabecera.Es_Inventariable = False Then
+                                If vArticulo.Article.Es_Inventariable = False Then
                                     If vRapport Then
                                         vErrores &= String.Format("EL ARTÍCULO {0} NO ES INVENTARIABLE >>> {1}", vCodigoArticulo, vCvsBufer) & vbCrLf
                                     End If
                                     Continue For
                                 End If
 
-                                vDesArt = vArticulo.Cabecera.Descripcion
+                                vDesArt = vArticulo.Article.Descripcion
 
                                 If zDecimales.TryParseRenverel(vComponents(8), vUnidades) = False Then
                                     If vRapport Then
@@ -938,7 +938,7 @@ Partial Public Class ImportRunner
                                 vLin.Linea = CInt(vItemAutoinc)
                                 vLin.Cod_Articulo = vCodigoArticulo
                                 vLin.Descripcion_Articulo = vDesArt
-                                vLin.Uds = FUdsAlmacen(vUnidades)
+                                vLin.Uds = zDecimales.FUdsAlmacen(vUnidades)
                                 vLin.Precio = vPreu
                                 vLin.Dto = 0
                                 vLin.Cod_IVA = vCodIvaCalculado
