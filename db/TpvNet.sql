@@ -3,6 +3,24 @@
 -- 058_CapaDatosCocina and 062_CopiasProgramables: each table and column their statements use, with keys.
 -- The SQL Server stand-in (stubs/SqlServer) creates it in a new database at start.
 
+CREATE TABLE [dbo].[Activacion_RebajasLineasTyC] (
+    [Codigo] decimal(1, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Temporada] varchar(10) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Activacion_RebajasLineasTyC] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Activacion_RebajasTyC] (
+    [Codigo] decimal(1, 0) NOT NULL,
+    [Activar_Rebajas] decimal(1, 0) NULL,
+    [Fecha_Limite_Rebajas] datetime NULL,
+    [Todas_Las_Temporadas] bit NULL,
+    CONSTRAINT [PK_Activacion_RebajasTyC] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Agencias_Transporte] (
     [Codigo] decimal(3, 0) NOT NULL,
     [Nombre] varchar(255) NULL,
@@ -2862,6 +2880,22 @@ CREATE TABLE [dbo].[Config_HandyTablet] (
 )
 GO
 
+CREATE TABLE [dbo].[Config_ImpresionSegundoDocumento] (
+    [Codigo] decimal(1, 0) NOT NULL,
+    [Activar] bit NULL,
+    [Importe] decimal(14, 5) NULL,
+    [HoraIni] datetime NULL,
+    [HoraFin] datetime NULL,
+    [Diseno_TB] varchar(255) NULL,
+    [Diseno_TM] varchar(255) NULL,
+    [Comentario_1] varchar(255) NULL,
+    [Comentario_2] varchar(255) NULL,
+    [Comentario_3] varchar(255) NULL,
+    [Comentario_4] varchar(255) NULL,
+    CONSTRAINT [PK_Config_ImpresionSegundoDocumento] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Config_InformeEmailPersonalizadoCierre] (
     [Terminal] decimal(5, 0) NOT NULL,
     [ImporteTotalCaja] bit NULL,
@@ -5195,6 +5229,13 @@ CREATE TABLE [dbo].[Monedas] (
 )
 GO
 
+CREATE TABLE [dbo].[MotivosDeTraspaso] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_MotivosDeTraspaso] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[NSerie_Lineas] (
     [Articulo] decimal(13, 0) NOT NULL,
     [N_Serie] varchar(255) NOT NULL,
@@ -6283,6 +6324,14 @@ CREATE TABLE [dbo].[PlantillaTAC] (
 )
 GO
 
+CREATE TABLE [dbo].[Poblaciones] (
+    [Codigo] varchar(10) NOT NULL,
+    [Poblacion] varchar(255) NULL,
+    [Provincia] varchar(255) NULL,
+    CONSTRAINT [PK_Poblaciones] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Precios_Temporales] (
     [Terminal] decimal(5, 0) NULL,
     [Articulo] decimal(13, 0) NULL,
@@ -6930,6 +6979,44 @@ CREATE TABLE [dbo].[Repartidores] (
 )
 GO
 
+CREATE TABLE [dbo].[Representantes] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Nombre] varchar(255) NULL,
+    [Direccion] varchar(255) NULL,
+    [Poblacion] varchar(255) NULL,
+    [Codigo_Postal] varchar(255) NULL,
+    [Telefono1] varchar(255) NULL,
+    [Telefono2] varchar(255) NULL,
+    [Nif] varchar(255) NULL,
+    [Comision] decimal(18, 2) NULL,
+    [Retencion] decimal(18, 2) NULL,
+    [Observaciones] varchar(255) NULL,
+    CONSTRAINT [PK_Representantes] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Representantes_Comision_Articulos] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(18, 2) NULL,
+    [Tarifa] decimal(18, 2) NULL,
+    [Porcen_Comision] decimal(18, 2) NULL,
+    [Codigo_Cliente] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Representantes_Comision_Articulos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Representantes_Comision_Familias] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Familia] decimal(18, 2) NULL,
+    [Tarifa] decimal(18, 2) NULL,
+    [Porcen_Comision] decimal(18, 2) NULL,
+    [Codigo_Cliente] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Representantes_Comision_Familias] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[ReservaArticulos_Cabecera] (
     [Numero] decimal(6, 0) NOT NULL,
     [Fecha] datetime NULL,
@@ -7312,6 +7399,15 @@ CREATE TABLE [dbo].[SII_Config] (
     [RutaCobrosEfectivoPrueba] varchar(255) NULL,
     [TipoCertificado] int NULL,
     CONSTRAINT [PK_SII_Config] PRIMARY KEY ([Perfil])
+)
+GO
+
+CREATE TABLE [dbo].[Sonido_Articulo_Inexistente] (
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Repeticiones] decimal(3, 0) NULL,
+    [Intervalo] decimal(5, 0) NULL,
+    [Ejecutar_EnConfirmacionDePrecios] bit NULL,
+    CONSTRAINT [PK_Sonido_Articulo_Inexistente] PRIMARY KEY ([Terminal])
 )
 GO
 
@@ -9576,3 +9672,21 @@ CREATE TABLE [dbo].[Documentos_Cabecera] (
     CONSTRAINT [PK_Documentos_Cabecera] PRIMARY KEY ([Serie], [Numero])
 )
 GO
+
+CREATE TABLE [dbo].[Zonas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Tipo_Oferta] decimal(1, 0) NULL,
+    [Tipo_Precio_Oferta] decimal(1, 0) NULL,
+    [Dto_Oferta] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Zonas] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Zonas_Facturacion] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Zonas_Facturacion] PRIMARY KEY ([Codigo])
+)
+GO
+

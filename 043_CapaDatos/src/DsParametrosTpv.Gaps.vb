@@ -13,6 +13,8 @@ Partial Public Class DsParametrosTpv
 
     Private tableParametrosDelTerminal As ParametrosDelTerminalDataTable
 
+    Private tableTpv_ArticulosTyCPrecios As Tpv_ArticulosTyCPreciosDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -43,6 +45,13 @@ Partial Public Class DsParametrosTpv
     Public ReadOnly Property ParametrosDelTerminal() As ParametrosDelTerminalDataTable
         Get
             Return Me.tableParametrosDelTerminal
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Tpv_ArticulosTyCPrecios() As Tpv_ArticulosTyCPreciosDataTable
+        Get
+            Return Me.tableTpv_ArticulosTyCPrecios
         End Get
     End Property
 
@@ -103,6 +112,12 @@ Partial Public Class DsParametrosTpv
                 Me.tableParametrosDelTerminal.InitVars
             End If
         End If
+        Me.tableTpv_ArticulosTyCPrecios = CType(MyBase.Tables("Tpv_ArticulosTyCPrecios"),Tpv_ArticulosTyCPreciosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTpv_ArticulosTyCPrecios) Is Nothing) Then
+                Me.tableTpv_ArticulosTyCPrecios.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -117,6 +132,8 @@ Partial Public Class DsParametrosTpv
         MyBase.Tables.Add(Me.tableFormasDePago)
         Me.tableParametrosDelTerminal = New ParametrosDelTerminalDataTable()
         MyBase.Tables.Add(Me.tableParametrosDelTerminal)
+        Me.tableTpv_ArticulosTyCPrecios = New Tpv_ArticulosTyCPreciosDataTable()
+        MyBase.Tables.Add(Me.tableTpv_ArticulosTyCPrecios)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -130,6 +147,8 @@ Partial Public Class DsParametrosTpv
     Public Delegate Sub FormasDePagoRowChangeEventHandler(ByVal sender As Object, ByVal e As FormasDePagoRowChangeEvent)
 
     Public Delegate Sub ParametrosDelTerminalRowChangeEventHandler(ByVal sender As Object, ByVal e As ParametrosDelTerminalRowChangeEvent)
+
+    Public Delegate Sub Tpv_ArticulosTyCPreciosRowChangeEventHandler(ByVal sender As Object, ByVal e As Tpv_ArticulosTyCPreciosRowChangeEvent)
 
     Partial Public Class Tpv_ArticulosDataTable
 
@@ -8642,6 +8661,421 @@ Partial Public Class DsParametrosTpv
             End Get
         End Property
     End Class
+    Partial Public Class Tpv_ArticulosTyCPreciosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Tpv_ArticulosTyCPreciosRow)
+
+        Private columnArticulo As Global.System.Data.DataColumn
+
+        Private columnD1 As Global.System.Data.DataColumn
+
+        Private columnD2 As Global.System.Data.DataColumn
+
+        Private columnD3 As Global.System.Data.DataColumn
+
+        Private columnPVP1 As Global.System.Data.DataColumn
+
+        Private columnPVP2 As Global.System.Data.DataColumn
+
+        Private columnPVP3 As Global.System.Data.DataColumn
+
+        Private columnPVP4 As Global.System.Data.DataColumn
+
+        Private columnPVP5 As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Tpv_ArticulosTyCPrecios"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+
+        Public ReadOnly Property ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property D1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD1
+            End Get
+        End Property
+
+        Public ReadOnly Property D2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD2
+            End Get
+        End Property
+
+        Public ReadOnly Property D3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD3
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP1
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP2
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP3
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP4Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP4
+            End Get
+        End Property
+
+        Public ReadOnly Property PVP5Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPVP5
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Tpv_ArticulosTyCPreciosRow
+            Get
+                Return CType(Me.Rows(index),Tpv_ArticulosTyCPreciosRow)
+            End Get
+        End Property
+
+        Public Event Tpv_ArticulosTyCPreciosRowChanging As Tpv_ArticulosTyCPreciosRowChangeEventHandler
+
+        Public Event Tpv_ArticulosTyCPreciosRowChanged As Tpv_ArticulosTyCPreciosRowChangeEventHandler
+
+        Public Event Tpv_ArticulosTyCPreciosRowDeleting As Tpv_ArticulosTyCPreciosRowChangeEventHandler
+
+        Public Event Tpv_ArticulosTyCPreciosRowDeleted As Tpv_ArticulosTyCPreciosRowChangeEventHandler
+
+        Public Overloads Sub AddTpv_ArticulosTyCPreciosRow(ByVal row As Tpv_ArticulosTyCPreciosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTpv_ArticulosTyCPreciosRow(ByVal Articulo As Decimal, ByVal D1 As Decimal, ByVal D2 As Decimal, ByVal D3 As Decimal, ByVal PVP1 As Decimal, ByVal PVP2 As Decimal, ByVal PVP3 As Decimal, ByVal PVP4 As Decimal, ByVal PVP5 As Decimal) As Tpv_ArticulosTyCPreciosRow
+            Dim rowTpv_ArticulosTyCPreciosRow As Tpv_ArticulosTyCPreciosRow = CType(Me.NewRow,Tpv_ArticulosTyCPreciosRow)
+            Dim columnValuesArray() As Object = New Object() {Articulo, D1, D2, D3, PVP1, PVP2, PVP3, PVP4, PVP5}
+            rowTpv_ArticulosTyCPreciosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTpv_ArticulosTyCPreciosRow)
+            Return rowTpv_ArticulosTyCPreciosRow
+        End Function
+
+        Public Function FindByArticuloD1D2D3(ByVal Articulo As Decimal, ByVal D1 As Decimal, ByVal D2 As Decimal, ByVal D3 As Decimal) As Tpv_ArticulosTyCPreciosRow
+            Return CType(Me.Rows.Find(New Object() {Articulo, D1, D2, D3}),Tpv_ArticulosTyCPreciosRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Tpv_ArticulosTyCPreciosDataTable = CType(MyBase.Clone,Tpv_ArticulosTyCPreciosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Tpv_ArticulosTyCPreciosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnArticulo = MyBase.Columns("Articulo")
+            Me.columnD1 = MyBase.Columns("D1")
+            Me.columnD2 = MyBase.Columns("D2")
+            Me.columnD3 = MyBase.Columns("D3")
+            Me.columnPVP1 = MyBase.Columns("PVP1")
+            Me.columnPVP2 = MyBase.Columns("PVP2")
+            Me.columnPVP3 = MyBase.Columns("PVP3")
+            Me.columnPVP4 = MyBase.Columns("PVP4")
+            Me.columnPVP5 = MyBase.Columns("PVP5")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnArticulo = New Global.System.Data.DataColumn("Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArticulo)
+            Me.columnD1 = New Global.System.Data.DataColumn("D1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD1)
+            Me.columnD2 = New Global.System.Data.DataColumn("D2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD2)
+            Me.columnD3 = New Global.System.Data.DataColumn("D3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD3)
+            Me.columnPVP1 = New Global.System.Data.DataColumn("PVP1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP1)
+            Me.columnPVP2 = New Global.System.Data.DataColumn("PVP2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP2)
+            Me.columnPVP3 = New Global.System.Data.DataColumn("PVP3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP3)
+            Me.columnPVP4 = New Global.System.Data.DataColumn("PVP4", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP4)
+            Me.columnPVP5 = New Global.System.Data.DataColumn("PVP5", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPVP5)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnArticulo, Me.columnD1, Me.columnD2, Me.columnD3}, true))
+            Me.columnArticulo.AllowDBNull = false
+            Me.columnD1.AllowDBNull = false
+            Me.columnD2.AllowDBNull = false
+            Me.columnD3.AllowDBNull = false
+        End Sub
+
+        Public Function NewTpv_ArticulosTyCPreciosRow() As Tpv_ArticulosTyCPreciosRow
+            Return CType(Me.NewRow,Tpv_ArticulosTyCPreciosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Tpv_ArticulosTyCPreciosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Tpv_ArticulosTyCPreciosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Tpv_ArticulosTyCPreciosRowChanged(Me, New Tpv_ArticulosTyCPreciosRowChangeEvent(CType(e.Row,Tpv_ArticulosTyCPreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Tpv_ArticulosTyCPreciosRowChanging(Me, New Tpv_ArticulosTyCPreciosRowChangeEvent(CType(e.Row,Tpv_ArticulosTyCPreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Tpv_ArticulosTyCPreciosRowDeleted(Me, New Tpv_ArticulosTyCPreciosRowChangeEvent(CType(e.Row,Tpv_ArticulosTyCPreciosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Tpv_ArticulosTyCPreciosRowDeleting(Me, New Tpv_ArticulosTyCPreciosRowChangeEvent(CType(e.Row,Tpv_ArticulosTyCPreciosRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTpv_ArticulosTyCPreciosRow(ByVal row As Tpv_ArticulosTyCPreciosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Tpv_ArticulosTyCPreciosRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableTpv_ArticulosTyCPrecios As Tpv_ArticulosTyCPreciosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTpv_ArticulosTyCPrecios = CType(Me.Table,Tpv_ArticulosTyCPreciosDataTable)
+        End Sub
+
+        Public Property Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Articulo' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property D1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.D1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D1' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.D1Column) = value
+            End Set
+        End Property
+
+        Public Property D2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.D2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D2' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.D2Column) = value
+            End Set
+        End Property
+
+        Public Property D3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.D3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D3' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.D3Column) = value
+            End Set
+        End Property
+
+        Public Property PVP1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.PVP1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP1' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.PVP1Column) = value
+            End Set
+        End Property
+
+        Public Property PVP2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.PVP2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP2' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.PVP2Column) = value
+            End Set
+        End Property
+
+        Public Property PVP3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.PVP3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP3' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.PVP3Column) = value
+            End Set
+        End Property
+
+        Public Property PVP4() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.PVP4Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP4' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.PVP4Column) = value
+            End Set
+        End Property
+
+        Public Property PVP5() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableTpv_ArticulosTyCPrecios.PVP5Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PVP5' in table 'Tpv_ArticulosTyCPrecios' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTpv_ArticulosTyCPrecios.PVP5Column) = value
+            End Set
+        End Property
+
+        Public Function IsPVP1Null() As Boolean
+            Return Me.IsNull(Me.tableTpv_ArticulosTyCPrecios.PVP1Column)
+        End Function
+
+        Public Sub SetPVP1Null()
+            Me(Me.tableTpv_ArticulosTyCPrecios.PVP1Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPVP2Null() As Boolean
+            Return Me.IsNull(Me.tableTpv_ArticulosTyCPrecios.PVP2Column)
+        End Function
+
+        Public Sub SetPVP2Null()
+            Me(Me.tableTpv_ArticulosTyCPrecios.PVP2Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPVP3Null() As Boolean
+            Return Me.IsNull(Me.tableTpv_ArticulosTyCPrecios.PVP3Column)
+        End Function
+
+        Public Sub SetPVP3Null()
+            Me(Me.tableTpv_ArticulosTyCPrecios.PVP3Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPVP4Null() As Boolean
+            Return Me.IsNull(Me.tableTpv_ArticulosTyCPrecios.PVP4Column)
+        End Function
+
+        Public Sub SetPVP4Null()
+            Me(Me.tableTpv_ArticulosTyCPrecios.PVP4Column) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsPVP5Null() As Boolean
+            Return Me.IsNull(Me.tableTpv_ArticulosTyCPrecios.PVP5Column)
+        End Function
+
+        Public Sub SetPVP5Null()
+            Me(Me.tableTpv_ArticulosTyCPrecios.PVP5Column) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Public Class Tpv_ArticulosTyCPreciosRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Tpv_ArticulosTyCPreciosRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Tpv_ArticulosTyCPreciosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Tpv_ArticulosTyCPreciosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
 
 Namespace DsParametrosTpvTableAdapters
