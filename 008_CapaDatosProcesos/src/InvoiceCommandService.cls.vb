@@ -189,7 +189,7 @@ Partial Public Class InvoiceCommandService
 
         Dim alternativeSeries = ""
         If order.UsesAlternativeSeries Then
-            alternativeSeries = seriesCatalog.GetAlternativeSeries(CType(order.Cabecera.Tipo, TiposComanda))
+            alternativeSeries = seriesCatalog.ObtenerSerieTipo(CType(order.Cabecera.Tipo, TiposComanda))
         End If
         If alternativeSeries <> "" Then
             header.DocumentSeries = alternativeSeries
@@ -225,11 +225,11 @@ Partial Public Class InvoiceCommandService
         End If
 
         If order.Cabecera.Regalo Then
-            header.DocumentSeries = seriesCatalog.GetGiftSeries(CType(order.Cabecera.Tipo, TiposComanda))
+            header.DocumentSeries = seriesCatalog.ObtenerSerieRegalo(CType(order.Cabecera.Tipo, TiposComanda))
         End If
 
         If order.Cabecera.ComandaFacturada_Weblink Then
-            header.DocumentSeries = seriesCatalog.GetWeblinkSeries(CType(order.Cabecera.Tipo, TiposComanda))
+            header.DocumentSeries = seriesCatalog.ObtenerSerieWeblink(CType(order.Cabecera.Tipo, TiposComanda))
             usesPendingSeries = True
             isWeblink = True
         End If
@@ -239,7 +239,7 @@ Partial Public Class InvoiceCommandService
         ' ticket-zero series) OrElse (weblink order on a weblink series). Either case turns the
         ' document into Ticket_0 and records which route caused it for the series check below.
         If usesPendingSeries AndAlso seriesCatalog.IsTicketZeroSeries(header.DocumentSeries) OrElse
-           order.Cabecera.ComandaFacturada_Weblink AndAlso seriesCatalog.IsWeblinkSeries(header.DocumentSeries) Then
+           order.Cabecera.ComandaFacturada_Weblink AndAlso seriesCatalog.ComandasFacturadasWeblink_ComprobarSerieComanda(header.DocumentSeries) Then
 
             header.DocumentType = ModTiposTpv.TiposDocumento.Ticket_0
             isTicketZero = True
@@ -259,7 +259,7 @@ Partial Public Class InvoiceCommandService
 
         Select Case header.DocumentType
             Case ModTiposTpv.TiposDocumento.Ticket, ModTiposTpv.TiposDocumento.Factura_Simplificada
-                If Not seriesCatalog.IsSimplifiedSeries(header.DocumentSeries) Then
+                If Not seriesCatalog.EsSerieTicket(header.DocumentSeries) Then
                     _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de FS.")
                     Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
                 End If
@@ -270,7 +270,7 @@ Partial Public Class InvoiceCommandService
                         Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
                     End If
                 ElseIf ticketZeroWeblink Then
-                    If Not seriesCatalog.IsWeblinkSeries(header.DocumentSeries) Then
+                    If Not seriesCatalog.ComandasFacturadasWeblink_ComprobarSerieComanda(header.DocumentSeries) Then
                         _log.AnyadirMensaje("  Imposible facturar: La serie destino no es de albaranes weblink.")
                         Return New InvoiceResult(InvoiceResult.ResultCode.Serie_Destino_Erronea)
                     End If

@@ -924,8 +924,8 @@ Partial Public Class Order2
          ' Prices are looked up as of the time the line was entered.
          calculador.ValidTo = linea.Hora
 
-         calculador.ProfileArticleRow = tasas.rho(linea.PLU, tarifa)
-         calculador.ArticleRow = tasas.rhn(linea.PLU)
+         calculador.ProfileArticleRow = tasas.getRowArticuloPerfil(linea.PLU, tarifa)
+         calculador.ArticleRow = tasas.ObtenerArticulo(linea.PLU)
          calculador.TemporaryPriceRow = tasas.roi(linea.PLU)
          calculador.TaxCode = tasas.roq(calculador.ProfileArticleRow, calculador.ArticleRow)
 
@@ -934,11 +934,11 @@ Partial Public Class Order2
 
          ' When both are set, the combined article wins and the half-2 article is not used.
          If calculador.IsCombinedPrice Then
-            calculador.AuxProfileArticleRow = tasas.rho(linea.PLU_Aux_Combinado, tarifa)
-            calculador.AuxArticleRow = tasas.rhn(linea.PLU_Aux_Combinado)
+            calculador.AuxProfileArticleRow = tasas.getRowArticuloPerfil(linea.PLU_Aux_Combinado, tarifa)
+            calculador.AuxArticleRow = tasas.ObtenerArticulo(linea.PLU_Aux_Combinado)
          ElseIf calculador.HasAuxiliaryArticle Then
-            calculador.AuxProfileArticleRow = tasas.rho(linea.PLU_Mitad2, tarifa)
-            calculador.AuxArticleRow = tasas.rhn(linea.PLU_Mitad2)
+            calculador.AuxProfileArticleRow = tasas.getRowArticuloPerfil(linea.PLU_Mitad2, tarifa)
+            calculador.AuxArticleRow = tasas.ObtenerArticulo(linea.PLU_Mitad2)
          End If
 
          calculador.IsCombinedSale = tasas.rie(calculador.ProfileArticleRow, calculador.ArticleRow)
@@ -1065,8 +1065,8 @@ Partial Public Class Order2
          ' Only supplements with Suplemento_De_Menu False are repriced; menu supplements keep
          ' their prices. The sum further down still includes menu supplements.
          For Each supLinea As CapaDatos.DsComandas.Comandas_SuplementosRow In Lin(Tabla.Suplementos).Select("Linea_Comandas = " & linea.Linea & " AND Suplemento_De_Menu = False")
-            calculador.ProfileArticleRow = tasas.rho(supLinea.PLU, tarifa)
-            calculador.ArticleRow = tasas.rhn(supLinea.PLU)
+            calculador.ProfileArticleRow = tasas.getRowArticuloPerfil(supLinea.PLU, tarifa)
+            calculador.ArticleRow = tasas.ObtenerArticulo(supLinea.PLU)
             calculador.TemporaryPriceRow = tasas.roi(supLinea.PLU)
             calculador.TaxCode = tasas.roq(calculador.ProfileArticleRow, calculador.ArticleRow)
 
@@ -2122,7 +2122,7 @@ Partial Public Class Order2
          For Each menuDoc As CapaDatos.DsDocumentos.Documentos_MenusRow In documento.Lin(2).Select(String.Format("Linea_Documentos = {0}", lineaDoc.Linea))
             Dim lineaMenu As Decimal = comanda.Lineas_MaximoValorEntero(Tabla.Menus) + 1
             Dim pmc, upc As Decimal
-            Dim articulo As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = tasas.rhn(menuDoc.PLU)
+            Dim articulo As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = tasas.ObtenerArticulo(menuDoc.PLU)
 
             If articulo IsNot Nothing Then
                pmc = articulo.PMC
@@ -2374,8 +2374,8 @@ Partial Public Class Order2
                   Dim precioPerfil, precioTarifa, precioPactado As Decimal
 
                   For Each linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
-                     calcPerfil.ProfileArticleRow = tasas.rho(linea.PLU, tarifa)
-                     calcPerfil.ArticleRow = tasas.rhn(linea.PLU)
+                     calcPerfil.ProfileArticleRow = tasas.getRowArticuloPerfil(linea.PLU, tarifa)
+                     calcPerfil.ArticleRow = tasas.ObtenerArticulo(linea.PLU)
                      calcPerfil.TemporaryPriceRow = tasas.roi(linea.PLU)
                      calcPerfil.TaxCode = tasas.roq(calcPerfil.ProfileArticleRow, calcPerfil.ArticleRow)
                      calcPerfil.CalculatePrices()
@@ -2383,8 +2383,8 @@ Partial Public Class Order2
                      ' 10.00 with 10% gives 9.00.
                      precioPerfil = calcPerfil.Result.rsk * (1 - calcPerfil.Result.rsf / 100)
 
-                     calcTarifa.ProfileArticleRow = tasas.rho(linea.PLU, tarifa)
-                     calcTarifa.ArticleRow = tasas.rhn(linea.PLU)
+                     calcTarifa.ProfileArticleRow = tasas.getRowArticuloPerfil(linea.PLU, tarifa)
+                     calcTarifa.ArticleRow = tasas.ObtenerArticulo(linea.PLU)
                      calcTarifa.TemporaryPriceRow = tasas.roi(linea.PLU)
                      calcTarifa.TaxCode = tasas.roq(calcTarifa.ProfileArticleRow, calcTarifa.ArticleRow)
                      calcTarifa.CalculatePrices()
@@ -2817,7 +2817,7 @@ Partial Public Class Order2
          For Each menuDoc As CapaDatos.DsDocumentos.Documentos_MenusRow In documento.Lin(2).Select(String.Format("Linea_Documentos = {0}", lineaDoc.Linea))
             Dim lineaMenu As Decimal = comanda.Lineas_MaximoValorEntero(Tabla.Menus) + 1
             Dim pmc, upc As Decimal
-            Dim articulo As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = tasas.rhn(menuDoc.PLU)
+            Dim articulo As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = tasas.ObtenerArticulo(menuDoc.PLU)
 
             If articulo IsNot Nothing Then
                pmc = articulo.PMC

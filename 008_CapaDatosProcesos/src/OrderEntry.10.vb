@@ -566,8 +566,8 @@ Partial Public Class OrderEntry
             End If
             ' profileArticle may be Nothing. Where it exists, its flags take precedence over the
             ' article's. The article itself is required.
-            Dim profileArticle As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = _configuration.rho(articleCode, nrb())
-            Dim article As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = _configuration.rhn(articleCode)
+            Dim profileArticle As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = _configuration.getRowArticuloPerfil(articleCode, nrb())
+            Dim article As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = _configuration.ObtenerArticulo(articleCode)
             If article Is Nothing Then
                 MessageBoxError(Traducs.Traducs.Traduc(9626), False, False)
                 Return
@@ -651,7 +651,7 @@ Partial Public Class OrderEntry
                         calculator.TerminalPriceTypeRow = _configuration.TerminalPriceType
                         ' RoomPriceTypeRow is set only for Salon orders.
                         If calculator.OrderType = CapaUtil.ModTiposTpv.TiposComanda.Salon Then
-                            calculator.RoomPriceTypeRow = _configuration.rmh(OrderNumber)
+                            calculator.RoomPriceTypeRow = _configuration.GetRoomPriceType(OrderNumber)
                         End If
                         calculator.ProfileArticleRow = profileArticle
                         calculator.ArticleRow = article

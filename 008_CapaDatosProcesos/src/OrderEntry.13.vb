@@ -92,8 +92,8 @@ Partial Public Class OrderEntry
         Dim ArticuloPerfil_AC As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = Nothing
         Dim Tpv_Articulo_AC As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = Nothing
 
-        ArticuloPerfil = _configuration.rho(PLU, Me.nrb())
-        Tpv_Articulo = _configuration.rhn(PLU)
+        ArticuloPerfil = _configuration.getRowArticuloPerfil(PLU, Me.nrb())
+        Tpv_Articulo = _configuration.ObtenerArticulo(PLU)
 
         ' The main article must exist in the terminal parameters; without it nothing is added and
         ' no combined state has been touched yet.
@@ -106,8 +106,8 @@ Partial Public Class OrderEntry
         ' auxiliary PLU are present. Both must resolve before any combined state is set up below.
         If Not TipoCombinacionPlus = CapaUtil.ModTiposTpv.CombinacionesPlus.Ninguno AndAlso PLU_Auxiliar_Combinado > 0 Then
 
-            ArticuloPerfil_AC = _configuration.rho(PLU_Auxiliar_Combinado, Me.nrb())
-            Tpv_Articulo_AC = _configuration.rhn(PLU_Auxiliar_Combinado)
+            ArticuloPerfil_AC = _configuration.getRowArticuloPerfil(PLU_Auxiliar_Combinado, Me.nrb())
+            Tpv_Articulo_AC = _configuration.ObtenerArticulo(PLU_Auxiliar_Combinado)
 
             If Tpv_Articulo_AC Is Nothing Then
                 Dim Msg As String = ""
@@ -201,7 +201,7 @@ Partial Public Class OrderEntry
             .TerminalPriceTypeRow = _configuration.TerminalPriceType
             ' A room price type is set only for table orders, using OrderNumber as the room key.
             If .OrderType = CapaUtil.ModTiposTpv.TiposComanda.Mesa Then
-                .RoomPriceTypeRow = _configuration.rmh(CDec(Me.OrderNumber))
+                .RoomPriceTypeRow = _configuration.GetRoomPriceType(CDec(Me.OrderNumber))
             End If
             ' In the combined cases the combined source supplies the main rows and the auxiliary
             ' pair goes in the Aux fields. Temporary price and tax code are set only for a plain

@@ -461,9 +461,9 @@ Partial Public Class OrderEntry
                         pFormaPago = _configuration.FormaPagoEfectivo
                     End If
                 Case ModTiposTpv.PagosDirectos.Tarjeta
-                    pPagoDirecto = pMensajesAuxiliaresCruzado.IsExempt AndAlso _configuration.Parametros.Forma_Pago_Directo_Tarjeta > 0
+                    pPagoDirecto = pMensajesAuxiliaresCruzado.IsExempt AndAlso _configuration.TerminalSettings.Forma_Pago_Directo_Tarjeta > 0
                     If pPagoDirecto Then
-                        pFormaPago = _configuration.ObtenerFormaPago(_configuration.Parametros.Forma_Pago_Directo_Tarjeta, True)
+                        pFormaPago = _configuration.ObtenerFormaPago(_configuration.TerminalSettings.Forma_Pago_Directo_Tarjeta, True)
                     End If
                 Case Else
                     pPagoDirecto = False

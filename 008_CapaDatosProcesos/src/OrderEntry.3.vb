@@ -259,11 +259,11 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        ' The drawer opens at most once, on the first payment whose method rlo accepts. It does
+        ' The drawer opens at most once, on the first payment whose method is cash. It does
         ' not open at all when atfe is set and the credit note totals zero.
         If Not (AppConfig.SessionSettings.atfe And abono.Cabecera.Total_Con_Propina = 0) Then
             For Each rowPago As Documentos_PagosRow In abono.Lin(8).Select()
-                If _configuration.rlo(rowPago.Forma_Pago) Then
+                If _configuration.EsFormaPagoEfectivo(rowPago.Forma_Pago) Then
                     Dim sesion As New CashierSession(abono, Me)
                     OpenCashDrawer(True, sesion)
                     Exit For
@@ -661,8 +661,8 @@ Partial Public Class OrderEntry
         ApplyExternalPayments(pagosExternos)
 
         ' Only payments whose Fecha_Pago equals the session date reach the cashier notices.
-        CashierNotices.pqz(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), True)
-        CashierNotices.pqw(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), False)
+        CashierNotices.pqz(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), True)
+        CashierNotices.pqw(CType(documento.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.ObtenerFormasPagoAviso(), False)
 
         RefreshScreen()
 

@@ -37,11 +37,11 @@ Partial Public Class OrderEntry
         Dim tipoSerie As FiscalRegistry.DocumentKind
         Dim formaPago As DsFormasDePago.FormasDePagoRow
 
-        ' Each block differs only in the slot number used for Forma_PagoN, qga and the
+        ' Each block differs only in the slot number used for Forma_PagoN, GetPaymentMethodSeries and the
         ' SecondDocumentIndex comparison, so a change to the rule must be made in all ten.
         If _configuration.TerminalSettings.Forma_Pago1 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago1)
-            sSerie = ConfigContext.qga(1)
+            sSerie = ConfigContext.GetPaymentMethodSeries(1)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 1 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -60,7 +60,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago2 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago2)
-            sSerie = ConfigContext.qga(2)
+            sSerie = ConfigContext.GetPaymentMethodSeries(2)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 2 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -76,7 +76,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago3 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago3)
-            sSerie = ConfigContext.qga(3)
+            sSerie = ConfigContext.GetPaymentMethodSeries(3)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 3 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -92,7 +92,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago4 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago4)
-            sSerie = ConfigContext.qga(4)
+            sSerie = ConfigContext.GetPaymentMethodSeries(4)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 4 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -108,7 +108,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago5 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago5)
-            sSerie = ConfigContext.qga(5)
+            sSerie = ConfigContext.GetPaymentMethodSeries(5)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 5 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -124,7 +124,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago6 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago6)
-            sSerie = ConfigContext.qga(6)
+            sSerie = ConfigContext.GetPaymentMethodSeries(6)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 6 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -140,7 +140,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago7 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago7)
-            sSerie = ConfigContext.qga(7)
+            sSerie = ConfigContext.GetPaymentMethodSeries(7)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 7 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -156,7 +156,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago8 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago8)
-            sSerie = ConfigContext.qga(8)
+            sSerie = ConfigContext.GetPaymentMethodSeries(8)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 8 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -172,7 +172,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago9 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago9)
-            sSerie = ConfigContext.qga(9)
+            sSerie = ConfigContext.GetPaymentMethodSeries(9)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 9 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -188,7 +188,7 @@ Partial Public Class OrderEntry
 
         If _configuration.TerminalSettings.Forma_Pago10 <> 0 Then
             formaPago = PaymentFormNames.blgq(_configuration.TerminalSettings.Forma_Pago10)
-            sSerie = ConfigContext.qga(10)
+            sSerie = ConfigContext.GetPaymentMethodSeries(10)
             tipoSerie = FiscalRegistry.bkhs(sSerie)
             If _configuration.SecondDocumentIndex = 10 Then
                 If tipoSerie <> FiscalRegistry.DocumentKind.AlbaranExterno Then
@@ -346,7 +346,7 @@ Partial Public Class OrderEntry
             Else
                 ProfileNumber = WorkGroup.Num_Perfil_DepArt
             End If
-            _configuration.rhi(ProfileNumber, False)
+            _configuration.ApplyDocumentCode(ProfileNumber, False)
         End If
         HasError = _configuration.HasPendingSync
         ErrorMessage = _configuration.TerminalName
@@ -578,7 +578,7 @@ Partial Public Class OrderEntry
                 CandidatoInicioPedido.TerminalPriceTypeRow = _configuration.TerminalPriceType
                 ' The room price type applies only to pre-orders and is keyed by OrderNumber.
                 If CandidatoInicioPedido.OrderType = ModTiposTpv.TiposComanda.PreComanda Then
-                    CandidatoInicioPedido.RoomPriceTypeRow = _configuration.rmh(Me.OrderNumber)
+                    CandidatoInicioPedido.RoomPriceTypeRow = _configuration.GetRoomPriceType(Me.OrderNumber)
                 End If
                 ' IsSplit takes precedence over IsCustomerLinked. In both modes the main rows come
                 ' from SplitSource or MergeSource and the added article goes into the Aux rows.
@@ -642,7 +642,7 @@ Partial Public Class OrderEntry
             CandidatoInicio2.FirstIndex = Me.OrderNumber
             CandidatoInicio2.TerminalPriceTypeRow = _configuration.TerminalPriceType
             If CandidatoInicio2.OrderType = ModTiposTpv.TiposComanda.PreComanda Then
-                CandidatoInicio2.RoomPriceTypeRow = _configuration.rmh(Me.OrderNumber)
+                CandidatoInicio2.RoomPriceTypeRow = _configuration.GetRoomPriceType(Me.OrderNumber)
             End If
             ' Same precedence and row placement as in the customer-order candidate, and the two
             ' blocks must stay aligned.
@@ -703,7 +703,7 @@ Partial Public Class OrderEntry
             If Me.ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoProveedor OrElse Me.ArticleSelection.FlowKind = CustomerMaintenance.OrderFlowKind.EditandoPedidoClienteOProveedor Then
                 CandidatoSincroFin._orderType = Me._orderType
                 CandidatoSincroFin._terminalParams = _configuration.TerminalSettings
-                CandidatoSincroFin._isManual = _configuration.rnv(obu())
+                CandidatoSincroFin._isManual = _configuration.IsManualPricing(obu())
                 CandidatoSincroFin._priceDate = _sessionDate
                 CandidatoSincroFin._profileArticle = PerfilArticulosRow
                 CandidatoSincroFin._article = ArticulosRow

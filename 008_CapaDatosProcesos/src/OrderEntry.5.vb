@@ -88,8 +88,8 @@ Partial Public Class OrderEntry
 			sizeColorPriceRow = Nothing
 		End If
 
-		Dim profileRow As Tpv_ArticulosPerfilRow = _configuration.rho(articleCode, nrb())
-		Dim articleRow As Tpv_ArticulosRow = _configuration.rhn(articleCode)
+		Dim profileRow As Tpv_ArticulosPerfilRow = _configuration.getRowArticuloPerfil(articleCode, nrb())
+		Dim articleRow As Tpv_ArticulosRow = _configuration.ObtenerArticulo(articleCode)
 		If articleRow Is Nothing Then
 			If _configuration.PlaysMissingItemSound Then
 				Dim repeatHandler As ConfirmationRepeatHandler = Me._confirmationRepeat

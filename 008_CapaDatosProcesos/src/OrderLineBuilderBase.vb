@@ -79,7 +79,7 @@ Partial Public MustInherit Class OrderLineBuilderBase
             lArticPlu = linCap.Codigo
             'Recuperar Datos
             pstRowArtPerf = mTerminalConfig.getRowArticuloPerfil(lArticPlu, CDec(PriceLevel))
-            pstRowArt = mTerminalConfig.getRowArticulo(lArticPlu)
+            pstRowArt = mTerminalConfig.ObtenerArticulo(lArticPlu)
             descevOConLibreModificada = False
             If pstRowArtPerf Is Nothing AndAlso pstRowArt Is Nothing Then
                 ' A code not found in either catalogue is retried as the free-description article,
@@ -87,7 +87,7 @@ Partial Public MustInherit Class OrderLineBuilderBase
                 ' are what the free-description test further down reads.
                 If FreeDescriptionCode > 0 Then 'Valor Descripcion Libre
                     pstRowArtPerf = mTerminalConfig.getRowArticuloPerfil(FreeDescriptionCode, CDec(PriceLevel))
-                    pstRowArt = mTerminalConfig.getRowArticulo(FreeDescriptionCode)
+                    pstRowArt = mTerminalConfig.ObtenerArticulo(FreeDescriptionCode)
                     If pstRowArtPerf IsNot Nothing Then pstRowArtPerf.Descripcion_Libre = True
                     If pstRowArt IsNot Nothing Then pstRowArt.Es_Descripcion_Libre = True
                     lArticPlu = FreeDescriptionCode

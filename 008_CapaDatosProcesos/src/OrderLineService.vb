@@ -20,8 +20,8 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
 
   Private Function Regs_Inmr_Inr(ByVal Prd As CapaDatosProcesos.InterfacesComanda.ComandaLinea, ByVal Cmd As Order2, ByVal TComanda As CapaUtil.ModTiposTpv.TiposComanda, ByVal Empleado_Pedido As Decimal, ByVal De As PosTerminalConfig, ByVal PerfilTarifa As Integer, ByVal IvaForzado As TerminalSeriesCatalog) As AddOrderItemsCommand.AddOrderItemsStep
     Dim Plu As Decimal = Prd.Codigo()
-    Dim RP As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = De.rho(Plu, PerfilTarifa)
-    Dim R As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = De.rhn(Plu)
+    Dim RP As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = De.getRowArticuloPerfil(Plu, PerfilTarifa)
+    Dim R As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = De.ObtenerArticulo(Plu)
     ' The profile row takes precedence over the article row. The PLU is rejected only when neither
     ' exists.
     If RP Is Nothing AndAlso R Is Nothing Then Return AddOrderItemsCommand.AddOrderItemsStep.PLUInexistente

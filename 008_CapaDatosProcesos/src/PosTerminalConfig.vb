@@ -48,7 +48,7 @@ Partial Public Class PosTerminalConfig
     Dim _extraTable As DataTable
     ReadOnly _noMoreTicketsData As DsConfigNoMasTickets
     ReadOnly _transferReasons As Global.CapaDatos_Stocks.DsMotivosTraspaso
-    ReadOnly _vatTable As Global.CapaDatos.VatDataSet.IvaDataTable
+    ReadOnly _vatTable As Global.CapaDatos.DsIva.IvaDataTable
     ReadOnly _androidPaymentMethods As Global.CapaDatos.DsConfigAndroid.Config_Android_FormasPagoDataTable
     Dim _allowsSplitTickets As Boolean
     Dim _allowsTipping As Boolean
@@ -250,6 +250,14 @@ Partial Public Class PosTerminalConfig
         _terminals = New DsTerminales
         _jalterixData = New DsJalterix
         _loyaltyData = New DsConfigFidelizacion
+        _profiles = New Dictionary(Of Decimal, DsPerfilesTpv)
+        _rooms = New DsSalones
+        _series = New DsSeries
+        _publicRelations = New DsRelacionesPublicas
+        _temporaryPricesData = New DsPreciosTemporales
+        _missingItemSoundData = New DsSonidoArticuloInexistente
+        _discountActivation = New DsActivacion_RebajasTyC
+        _secondDocumentTable = New DsImpresionSegundoDocumento.ConfiguracionDataTable
         _terminalName = ""
         _reportText = ""
         _discountTermsText = ""
@@ -296,6 +304,23 @@ Partial Public Class PosTerminalConfig
                     ta.Fill(_jalterixData.Config_Jalterix, "*", "Config_Jalterix", "", "Codigo", True)
                     _jalterixConfig = If(_jalterixData.Config_Jalterix.Count > 0, _jalterixData.Config_Jalterix(0), Nothing)
                     _hasJalterix = _jalterixConfig IsNot Nothing AndAlso Not _jalterixConfig.IsNull("ActivarJalterix") AndAlso _jalterixConfig.ActivarJalterix
+
+                    ta.Fill(_posParameters.Tpv_Articulos, "*", "Tpv_Articulos", "", "Codigo", True)
+                    ta.FillConParametros(_temporaryPricesData.Precios_Temporales, "*", "Precios_Temporales", "Terminal = @Codigo", Parametros, "Articulo", True)
+                    ta.Fill(_rooms.Salones, "*", "Salones", "", "Codigo", True)
+                    ta.Fill(_rooms.SalonesTipoPrecio, "*", "SalonesTipoPrecio", "", "Codigo, Linea", True)
+                    ta.Fill(_series.Series, "*", "Series", "", "Serie", True)
+
+                    ta.FillConParametros(_missingItemSoundData.Sonido_Articulo_Inexistente, "*", "Sonido_Articulo_Inexistente", "Terminal = @Codigo", Parametros, "", True)
+                    _playsMissingItemSound = _missingItemSoundData.Sonido_Articulo_Inexistente.Count > 0
+                    _missingItemSound = If(_playsMissingItemSound, _missingItemSoundData.Sonido_Articulo_Inexistente(0), Nothing)
+
+                    ta.Fill(_discountActivation.Activacion_RebajasTyC, "*", "Activacion_RebajasTyC", "", "Codigo", True)
+                    _discountActivationRow = If(_discountActivation.Activacion_RebajasTyC.Count > 0, _discountActivation.Activacion_RebajasTyC(0), Nothing)
+                    _discountTermsText = TextoRebajasActivas()
+
+                    ta.Fill(_secondDocumentTable, "*", "Config_ImpresionSegundoDocumento", "", "Codigo", True)
+                    _secondDocumentConfig = If(_secondDocumentTable.Rows.Count > 0, CType(_secondDocumentTable.Rows(0), DsImpresionSegundoDocumento.ConfiguracionRow), Nothing)
 
                     ta.Fill(_loyaltyData.Config_Fidelizacion, "*", "Config_Fidelizacion", "", "Codigo", True)
                     _loyaltyConfig = If(_loyaltyData.Config_Fidelizacion.Count > 0, _loyaltyData.Config_Fidelizacion(0), Nothing)
@@ -488,4 +513,537 @@ Partial Public Class PosTerminalConfig
         If _jalterixData IsNot Nothing Then _jalterixData.Dispose()
         If _loyaltyData IsNot Nothing Then _loyaltyData.Dispose()
     End Sub
+#Region "Artículos, perfiles y precios"
+
+    ''' <summary>
+    ''' The article of the terminal's article list (Tpv_Articulos), Nothing when it does not exist.
+    ''' </summary>
+    Public Function ObtenerArticulo(ByVal Codigo As Decimal) As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow
+        Return _posParameters.Tpv_Articulos.FindByCodigo(Codigo)
+    End Function
+
+    ''' <summary>
+    ''' The article as the price profile Perfil sells it (Tpv_ArticulosPerfil), Nothing when the
+    ''' profile does not hold it. The profile is read on first use.
+    ''' </summary>
+    Public Function getRowArticuloPerfil(ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow
+        If Not _profiles.ContainsKey(Perfil) Then ApplyDocumentCode(Perfil, False)
+        Return _profiles(Perfil).Tpv_ArticulosPerfil.FindByCod_Articulo(Codigo)
+    End Function
+
+    ''' <summary>
+    ''' Reads the articles of the price profile Perfil; with Releer a profile already read is
+    ''' read again.
+    ''' </summary>
+    Public Sub ApplyDocumentCode(ByVal Perfil As Decimal, ByVal Releer As Boolean)
+        SyncLock _syncLock
+            If _profiles.ContainsKey(Perfil) AndAlso Not Releer Then Return
+            Dim Datos As New DsPerfilesTpv
+            Using ta As New CapaUtil.zTableAdapter
+                ta.FillConParametros(Datos.Tpv_ArticulosPerfil, "*", "Tpv_ArticulosPerfil", "Perfil = @Perfil",
+                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Perfil", Perfil)}, "Cod_Articulo", True)
+            End Using
+            _profiles(Perfil) = Datos
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' The articles of the price profile Perfil.
+    ''' </summary>
+    Public Function GetPriceListTable(ByVal Perfil As Decimal) As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilDataTable
+        ApplyDocumentCode(Perfil, False)
+        Return _profiles(Perfil).Tpv_ArticulosPerfil
+    End Function
+
+    ''' <summary>
+    ''' A column of the profile's article, or of the article when there is no profile row; Nothing
+    ''' when neither holds it.
+    ''' </summary>
+    Private Shared Function ValorArticulo(ByVal FilaPerfil As DataRow, ByVal ColumnaPerfil As String, ByVal FilaArticulo As DataRow, ByVal ColumnaArticulo As String) As Object
+        If FilaPerfil IsNot Nothing Then
+            Return If(FilaPerfil.IsNull(ColumnaPerfil), Nothing, FilaPerfil(ColumnaPerfil))
+        End If
+        If FilaArticulo IsNot Nothing Then
+            Return If(FilaArticulo.IsNull(ColumnaArticulo), Nothing, FilaArticulo(ColumnaArticulo))
+        End If
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The VAT code the article is sold with: the profile's, else the article's.
+    ''' </summary>
+    Public Function roq(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Integer
+        Dim Valor As Object = ValorArticulo(FilaPerfil, "Cod_Iva_Venta", FilaArticulo, "Codigo_IVA_Venta")
+        Return If(Valor Is Nothing, 0, CInt(Valor))
+    End Function
+
+    ''' <summary>
+    ''' The VAT code of article Codigo in profile Perfil.
+    ''' </summary>
+    Public Function rhz(ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
+        Return roq(getRowArticuloPerfil(Codigo, Perfil), ObtenerArticulo(Codigo))
+    End Function
+
+    ''' <summary>
+    ''' The VAT percentage of article Codigo in profile Perfil.
+    ''' </summary>
+    Public Function ria(ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
+        Dim Valor As Object = ValorArticulo(getRowArticuloPerfil(Codigo, Perfil), "Iva", ObtenerArticulo(Codigo), "Iva")
+        Return If(Valor Is Nothing, 0D, CDec(Valor))
+    End Function
+
+    ''' <summary>
+    ''' The price of article Codigo in tariff Tarifa (1 to 5; any other value reads tariff 1) of
+    ''' profile Perfil, else of the article.
+    ''' </summary>
+    Public Function rhq(ByVal Tarifa As Decimal, ByVal Codigo As Decimal, ByVal Perfil As Decimal) As Decimal
+        Dim Columna As String = "PVP" & If(Tarifa >= 1 AndAlso Tarifa <= 5, CInt(Tarifa), 1)
+        Dim Valor As Object = ValorArticulo(getRowArticuloPerfil(Codigo, Perfil), Columna, ObtenerArticulo(Codigo), Columna)
+        Return If(Valor Is Nothing, 0D, CDec(Valor))
+    End Function
+
+    ''' <summary>
+    ''' True when the article is sold in proportions (any of proportions 2 to 9 active).
+    ''' </summary>
+    Public Function rie(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+        For n As Integer = 2 To 9
+            Dim Valor As Object = ValorArticulo(FilaPerfil, "Activar_Proporcion_" & n, FilaArticulo, "Es_Activar_Proporcion_" & n)
+            If Valor IsNot Nothing AndAlso CBool(Valor) Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' True when the article opens its comments on its own when it is sold.
+    ''' </summary>
+    Public Function rhu(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow) As Boolean
+        Dim Valor As Object = ValorArticulo(FilaPerfil, "Activar_Coment_Auto", FilaArticulo, "ActivarComentAuto")
+        Return Valor IsNot Nothing AndAlso CBool(Valor)
+    End Function
+
+    ''' <summary>
+    ''' The terminal's temporary price of the article, Nothing when it has none.
+    ''' </summary>
+    Public Function roi(ByVal Codigo As Decimal) As Global.CapaDatos.DsPreciosTemporales.Precios_TemporalesRow
+        For Each Fila As Global.CapaDatos.DsPreciosTemporales.Precios_TemporalesRow In _temporaryPricesData.Precios_Temporales.Select("Articulo = " & CapaUtil.zSQL.Numero(Codigo))
+            Return Fila
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The prices of the article's size/colour combination (Articulos_TyC), Nothing when it has
+    ''' none.
+    ''' </summary>
+    Public Function rir(ByVal TyC As CapaUtil.ModTiposTpv.TallaColorCopa) As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow
+        Dim Tabla As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosDataTable = _posParameters.Tpv_ArticulosTyCPrecios
+        Dim Fila As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow = Tabla.FindByArticuloD1D2D3(TyC.PLU, TyC.NumD1, TyC.NumD2, TyC.NumD3)
+        If Fila Is Nothing Then
+            Using ta As New CapaUtil.zTableAdapter
+                ta.FillConParametros(Tabla, "Articulo, D1, D2, D3, PVP1, PVP2, PVP3, PVP4, PVP5", "Articulos_TyC",
+                                     "Articulo = @Articulo AND D1 = @D1 AND D2 = @D2 AND D3 = @D3",
+                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", TyC.PLU), New SqlClient.SqlParameter("@D1", TyC.NumD1),
+                                                                                New SqlClient.SqlParameter("@D2", TyC.NumD2), New SqlClient.SqlParameter("@D3", TyC.NumD3)},
+                                     "", True, False)
+            End Using
+            Fila = Tabla.FindByArticuloD1D2D3(TyC.PLU, TyC.NumD1, TyC.NumD2, TyC.NumD3)
+        End If
+        Return Fila
+    End Function
+
+    ''' <summary>
+    ''' Fills the names of the article's size/colour dimensions and the description of each chosen
+    ''' value (dimensions whose number is above 0).
+    ''' </summary>
+    Public Sub riq(ByRef TyC As CapaUtil.ModTiposTpv.TallaColorCopa)
+        Dim Numeros() As Decimal = {TyC.NumD1, TyC.NumD2, TyC.NumD3}
+        Dim NombresD() As String = {"", "", ""}
+        Dim Descripciones() As String = {"", "", ""}
+        Using ta As New CapaUtil.zTableAdapter
+            ta.MostrarMensajesError = False
+            Dim Nombres As New DataTable("Articulos")
+            ta.FillConParametros(Nombres, "Nombre_DefinicionTyC_1, Nombre_DefinicionTyC_2, Nombre_DefinicionTyC_3", "Articulos", "Codigo = @Codigo",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", TyC.PLU)})
+            For n As Integer = 0 To 2
+                If Numeros(n) <= 0 Then Continue For
+                If Nombres.Rows.Count > 0 AndAlso Not IsDBNull(Nombres.Rows(0)(n)) Then NombresD(n) = CStr(Nombres.Rows(0)(n))
+                Dim Descripcion As Object = ta.EjecutarEscalarConParametros("SELECT Descripcion FROM Articulos_TyC_Definicion WHERE Codigo = @Codigo AND NumD = @NumD AND IdLinea = @IdLinea",
+                                                                            New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", TyC.PLU), New SqlClient.SqlParameter("@NumD", n + 1),
+                                                                                                                       New SqlClient.SqlParameter("@IdLinea", Numeros(n))})
+                If Descripcion IsNot Nothing AndAlso Not IsDBNull(Descripcion) Then Descripciones(n) = CStr(Descripcion)
+            Next
+        End Using
+        TyC.NombreD1 = NombresD(0) : TyC.DescripcionD1 = Descripciones(0)
+        TyC.NombreD2 = NombresD(1) : TyC.DescripcionD2 = Descripciones(1)
+        TyC.NombreD3 = NombresD(2) : TyC.DescripcionD3 = Descripciones(2)
+    End Sub
+
+    ''' <summary>
+    ''' True when the profile's article has a shop offer on Fecha; Oferta then holds it.
+    ''' </summary>
+    Public Shared Function riw(ByVal FilaPerfil As Global.CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow, ByVal Fecha As Date, ByRef Oferta As CapaUtil.ModTiposTpv.OfertaTda) As Boolean
+        Return LeerOferta(FilaPerfil, Fecha, Oferta)
+    End Function
+
+    ''' <summary>
+    ''' True when the article has a shop offer on Fecha; Oferta then holds it.
+    ''' </summary>
+    Public Shared Function rix(ByVal FilaArticulo As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosRow, ByVal Fecha As Date, ByRef Oferta As CapaUtil.ModTiposTpv.OfertaTda) As Boolean
+        Return LeerOferta(FilaArticulo, Fecha, Oferta)
+    End Function
+
+    ''' <summary>
+    ''' Reads the offer columns both article rows share. An offer is active when its type is not 0
+    ''' and Fecha falls within its dates (the minimum date means no limit).
+    ''' </summary>
+    Private Shared Function LeerOferta(ByVal Fila As DataRow, ByVal Fecha As Date, ByRef Oferta As CapaUtil.ModTiposTpv.OfertaTda) As Boolean
+        Oferta = Nothing
+        If Fila Is Nothing Then Return False
+        Dim N As Func(Of String, Decimal) = Function(c) If(Fila.IsNull(c), 0D, CDec(Fila(c)))
+        Dim Tipo As Decimal = N("Tipo_Oferta_Activa")
+        If Tipo = 0 Then Return False
+        Dim Desde As Date = If(Fila.IsNull("Fecha_Inicial_Oferta"), CapaUtil.zSQL.FechaMinima, CDate(Fila("Fecha_Inicial_Oferta")))
+        Dim Hasta As Date = If(Fila.IsNull("Fecha_Final_Oferta"), CapaUtil.zSQL.FechaMinima, CDate(Fila("Fecha_Final_Oferta")))
+        If Desde <> CapaUtil.zSQL.FechaMinima AndAlso Fecha.Date < Desde.Date Then Return False
+        If Hasta <> CapaUtil.zSQL.FechaMinima AndAlso Fecha.Date > Hasta.Date Then Return False
+        Oferta.Plu = If(Fila.Table.Columns.Contains("Codigo"), N("Codigo"), N("Cod_Articulo"))
+        Oferta.Tipo = CType(CInt(Tipo), CapaUtil.ModTiposTpv.TiposOfertaTDA)
+        Oferta.PrecioDto.Precio = N("Oferta1_Precio")
+        Oferta.PrecioDto.Descuento = N("Oferta1_Dto")
+        Oferta.Regalo.CadaXUds = N("Oferta2_Cada_x_Uds")
+        Oferta.Regalo.UdsRegalo = N("Oferta2_x_Uds_Regalo")
+        Oferta.Regalo.PluRegalo = N("Oferta2_Plu_Regalo")
+        Oferta.Regalo.DepartamentoRegalo = N("Oferta2_Dep_Regalo")
+        Oferta.Regalo.DescripRegalo = If(Fila.IsNull("Oferta2_Descrip_Regalo"), "", CStr(Fila("Oferta2_Descrip_Regalo")))
+        Oferta.SegundasUds.PrimerasXUds = N("Oferta3_Primeras_x_Uds")
+        Oferta.SegundasUds.TipoPrecioPrimeras = N("Oferta3_TipoPrecio_Primeras")
+        Oferta.SegundasUds.PrecioPrimeras = N("Oferta3_Precio_Primeras")
+        Oferta.SegundasUds.SiguientesXUds = N("Oferta3_Siguientes_x_Uds")
+        Oferta.SegundasUds.PrecioSiguientes = N("Oferta3_Precio_Siguientes")
+        Oferta.Conjunto.CadaXUds = N("Oferta4_Cada_x_Uds")
+        Oferta.Conjunto.Precio = N("Oferta4_Precio")
+        Oferta.PrecioCantidad.DesdeXUds_1 = N("Oferta5_Desde_x_Uds_1") : Oferta.PrecioCantidad.HastaXUds_1 = N("Oferta5_Hasta_x_Uds_1")
+        Oferta.PrecioCantidad.PrecioXUds_1 = N("Oferta5_Precio_1") : Oferta.PrecioCantidad.DtoXUds_1 = N("Oferta5_Descuento_1")
+        Oferta.PrecioCantidad.DesdeXUds_2 = N("Oferta5_Desde_x_Uds_2") : Oferta.PrecioCantidad.HastaXUds_2 = N("Oferta5_Hasta_x_Uds_2")
+        Oferta.PrecioCantidad.PrecioXUds_2 = N("Oferta5_Precio_2") : Oferta.PrecioCantidad.DtoXUds_2 = N("Oferta5_Descuento_2")
+        Oferta.PrecioCantidad.DesdeXUds_3 = N("Oferta5_Desde_x_Uds_3") : Oferta.PrecioCantidad.HastaXUds_3 = N("Oferta5_Hasta_x_Uds_3")
+        Oferta.PrecioCantidad.PrecioXUds_3 = N("Oferta5_Precio_3") : Oferta.PrecioCantidad.DtoXUds_3 = N("Oferta5_Descuento_3")
+        Oferta.PrecioCantidad.DesdeXUds_4 = N("Oferta5_Desde_x_Uds_4") : Oferta.PrecioCantidad.HastaXUds_4 = N("Oferta5_Hasta_x_Uds_4")
+        Oferta.PrecioCantidad.PrecioXUds_4 = N("Oferta5_Precio_4") : Oferta.PrecioCantidad.DtoXUds_4 = N("Oferta5_Descuento_4")
+        Oferta.TextoOfertaEnDescripcion = If(Fila.IsNull("Prefijo_Texto_Oferta"), "", CStr(Fila("Prefijo_Texto_Oferta")))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' True when the customer buys at agreed article prices.
+    ''' </summary>
+    Public Function IsManualPricing(ByVal Cliente As Decimal) As Boolean
+        If Cliente = 0 Then Return False
+        Using ta As New CapaUtil.zTableAdapter
+            Dim Cuantos As Object = ta.EjecutarEscalarConParametros("SELECT COUNT(*) FROM Clientes_PreciosPactadosArticulos WHERE Codigo = @Codigo",
+                                                                    New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Cliente)})
+            Return Cuantos IsNot Nothing AndAlso Not IsDBNull(Cuantos) AndAlso CInt(Cuantos) > 0
+        End Using
+    End Function
+
+    ''' <summary>
+    ''' The sales (rebajas) price active on the configuration's date ("1" to "3"), "" when none is:
+    ''' activation level 2 to 4 selects sale price 1 to 3 until its limit date.
+    ''' </summary>
+    Private Function TextoRebajasActivas() As String
+        If _discountActivationRow Is Nothing OrElse _discountActivationRow.IsNull("Activar_Rebajas") Then Return ""
+        Dim Nivel As Decimal = _discountActivationRow.Activar_Rebajas
+        If Nivel < 2 OrElse Nivel > 4 Then Return ""
+        If Not _discountActivationRow.IsNull("Fecha_Limite_Rebajas") AndAlso _discountActivationRow.Fecha_Limite_Rebajas <> CapaUtil.zSQL.FechaMinima AndAlso
+           _loadDate.Date > _discountActivationRow.Fecha_Limite_Rebajas.Date Then Return ""
+        Return CStr(Nivel - 1)
+    End Function
+
+#End Region
+
+#Region "Salones"
+
+    ''' <summary>
+    ''' The salons the terminal works with, by position: every salon when it works with all of
+    ''' them, else its usable salons 1 to 5. Salones is filled on first use.
+    ''' </summary>
+    Private Sub LeerSalonesUtilizables(ByVal Salones As Dictionary(Of Integer, Decimal))
+        If Salones.Count > 0 OrElse _terminalSettings Is Nothing Then Return
+        Dim Posicion As Integer = 0
+        If Not _terminalSettings.IsNull("Trabajar_ConTodosLosSalones") AndAlso _terminalSettings.Trabajar_ConTodosLosSalones Then
+            For Each Salon As Global.CapaDatos.DsSalones.SalonesRow In _rooms.Salones.Select("", "Codigo")
+                Posicion += 1
+                Salones(Posicion) = Salon.Codigo
+            Next
+            Return
+        End If
+        For n As Integer = 1 To 5
+            Dim Valor As Object = _terminalSettings("Salon_Utilizable" & n)
+            If Not IsDBNull(Valor) AndAlso CDec(Valor) <> 0 AndAlso Not Salones.ContainsValue(CDec(Valor)) Then
+                Posicion += 1
+                Salones(Posicion) = CDec(Valor)
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The terminal's salons that exist (Salones rows).
+    ''' </summary>
+    Public Function rme(ByVal Salones As Dictionary(Of Integer, Decimal)) As DataTable
+        LeerSalonesUtilizables(Salones)
+        Dim Tabla As DataTable = _rooms.Salones.Clone
+        For Each Codigo As Decimal In Salones.Values
+            Dim Fila As Global.CapaDatos.DsSalones.SalonesRow = _rooms.Salones.FindByCodigo(Codigo)
+            If Fila IsNot Nothing Then Tabla.ImportRow(Fila)
+        Next
+        Return Tabla
+    End Function
+
+    ''' <summary>
+    ''' When the terminal works with one salon only, Salon takes it and the answer is True.
+    ''' </summary>
+    Public Function rmt(ByRef Salon As Integer, ByVal Salones As Dictionary(Of Integer, Decimal)) As Boolean
+        Dim Tabla As DataTable = rme(Salones)
+        If Tabla.Rows.Count <> 1 Then Return False
+        Salon = CInt(Tabla.Rows(0)("Codigo"))
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The terminal's salons whose tables include Mesa.
+    ''' </summary>
+    Public Function rmz(ByVal Salones As Dictionary(Of Integer, Decimal), ByVal Mesa As Integer) As DataTable
+        Dim Tabla As DataTable = rme(Salones)
+        For Each Fila As DataRow In Tabla.Select()
+            Dim Inicial As Decimal = If(IsDBNull(Fila("Mesa_Inicial")), 0D, CDec(Fila("Mesa_Inicial")))
+            Dim Final As Decimal = If(IsDBNull(Fila("Mesa_Final")), 0D, CDec(Fila("Mesa_Final")))
+            If Mesa < Inicial OrElse Mesa > Final Then Fila.Delete()
+        Next
+        Tabla.AcceptChanges()
+        Return Tabla
+    End Function
+
+    ''' <summary>
+    ''' The terminal's default salon, else its first salon, 0 when it has none.
+    ''' </summary>
+    Public Function rmx(ByVal Salones As Dictionary(Of Integer, Decimal)) As Integer
+        If _terminalSettings IsNot Nothing AndAlso Not _terminalSettings.IsNull("Salon_Defecto") AndAlso _terminalSettings.Salon_Defecto <> 0 Then Return CInt(_terminalSettings.Salon_Defecto)
+        Dim Tabla As DataTable = rme(Salones)
+        Return If(Tabla.Rows.Count > 0, CInt(Tabla.Rows(0)("Codigo")), 0)
+    End Function
+
+    ''' <summary>
+    ''' True when the terminal works with more than one salon.
+    ''' </summary>
+    Public Function rmw() As Boolean
+        Return rme(New Dictionary(Of Integer, Decimal)).Rows.Count > 1
+    End Function
+
+    ''' <summary>
+    ''' The salon when it exists and the terminal works with it, else Nothing.
+    ''' </summary>
+    Public Function rmf(ByVal Salon As Integer, ByVal Salones As Dictionary(Of Integer, Decimal)) As Global.CapaDatos.DsSalones.SalonesRow
+        LeerSalonesUtilizables(Salones)
+        If Not Salones.ContainsValue(Salon) Then Return Nothing
+        Return _rooms.Salones.FindByCodigo(Salon)
+    End Function
+
+    ''' <summary>
+    ''' The salon's surcharge, 0 when it has none.
+    ''' </summary>
+    Public Function rml(ByVal Salon As Decimal) As Decimal
+        Dim Fila As Global.CapaDatos.DsSalones.SalonesRow = _rooms.Salones.FindByCodigo(Salon)
+        If Fila Is Nothing OrElse Fila.IsNull("Recargo") Then Return 0D
+        Return Fila.Recargo
+    End Function
+
+    ''' <summary>
+    ''' The salon's price type, Nothing when it has none.
+    ''' </summary>
+    Public Function GetRoomPriceType(ByVal Salon As Decimal) As Global.CapaDatos.DsSalones.SalonesTipoPrecioRow
+        For Each Fila As Global.CapaDatos.DsSalones.SalonesTipoPrecioRow In _rooms.SalonesTipoPrecio.Select("Codigo = " & CapaUtil.zSQL.Numero(Salon), "Linea")
+            Return Fila
+        Next
+        Return Nothing
+    End Function
+
+    ''' <summary>
+    ''' The working system: the terminal's (Sistema_Accesos); a handheld works on tables.
+    ''' </summary>
+    Public Function rgc(ByVal EsHandy As Boolean) As CapaUtil.ModTiposTpv.SistemasDeTrabajo
+        If EsHandy Then Return CapaUtil.ModTiposTpv.SistemasDeTrabajo.SoloMesas
+        If _terminalSettings Is Nothing OrElse _terminalSettings.IsNull("Sistema_Accesos") OrElse CDec(_terminalSettings("Sistema_Accesos")) = 0 Then Return CapaUtil.ModTiposTpv.SistemasDeTrabajo.BarraMesas
+        Return CType(CShort(_terminalSettings("Sistema_Accesos")), CapaUtil.ModTiposTpv.SistemasDeTrabajo)
+    End Function
+
+#End Region
+
+#Region "Formas de pago, series y otros datos del terminal"
+
+    Dim _initialCash As Decimal
+
+    ''' <summary>
+    ''' Keeps the initial cash of the session.
+    ''' </summary>
+    Public Sub rls(ByVal Importe As Decimal)
+        _initialCash = Importe
+    End Sub
+
+    ''' <summary>
+    ''' The cash payment method (code 1).
+    ''' </summary>
+    Public ReadOnly Property FormaPagoEfectivo As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow
+        Get
+            Return ObtenerFormaPago(1, True)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The terminal's first payment method, else cash.
+    ''' </summary>
+    Public ReadOnly Property FormaPagoPorDefecto As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow
+        Get
+            Return If(_paymentMethod1, FormaPagoEfectivo)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True for a payment method that takes cash and opens the drawer: one that gives change, may
+    ''' open the drawer and is plain or auxiliary cash.
+    ''' </summary>
+    Public Function EsFormaPagoEfectivo(ByVal Codigo As Decimal) As Boolean
+        Dim Fila As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow = ObtenerFormaPago(Codigo, True)
+        If Fila Is Nothing Then Return False
+        If Not Fila.IsNull("FP_SinCambio") AndAlso Fila.FP_SinCambio Then Return False
+        If Not Fila.IsNull("NoAbrirCajon") AndAlso Fila.NoAbrirCajon Then Return False
+        Dim Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales = ObtenerTipoFormaPagoEspecial(Codigo, False)
+        Return Tipo = CapaUtil.ModTiposTpv.TiposFPEspeciales.SinEspecificar OrElse Tipo = CapaUtil.ModTiposTpv.TiposFPEspeciales.EfectivoAuxiliar
+    End Function
+
+    ''' <summary>
+    ''' The codes of the payment methods whose amounts count for the cashier notices.
+    ''' </summary>
+    Public Function ObtenerFormasPagoAviso() As List(Of Decimal)
+        Dim Codigos As New List(Of Decimal)
+        For Each Fila As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow In _posParameters.FormasDePago.Select("Sumar_Importe_Aviso_Caja = True")
+            Codigos.Add(Fila.Codigo)
+        Next
+        Return Codigos
+    End Function
+
+    ''' <summary>
+    ''' The terminal's payment methods (slots 1 to 10) to choose from; cash (code 1) only when the
+    ''' totals were printed.
+    ''' </summary>
+    Public Function rlf(ByVal Detalle As ReportTotals.ReportTotalsDetail) As Global.CapaDatos.DsParametrosTpv.FormasDePagoDataTable
+        Dim Tabla As New Global.CapaDatos.DsParametrosTpv.FormasDePagoDataTable
+        If _terminalSettings Is Nothing Then Return Tabla
+        For n As Integer = 1 To 10
+            Dim Valor As Object = _terminalSettings("Forma_Pago" & n)
+            If IsDBNull(Valor) OrElse CDec(Valor) = 0 Then Continue For
+            If CDec(Valor) = 1 AndAlso (Detalle Is Nothing OrElse Not Detalle._isPrinted) Then Continue For
+            Dim Fila As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow = ObtenerFormaPago(CDec(Valor), False)
+            If Fila IsNot Nothing AndAlso Tabla.FindByCodigo(Fila.Codigo) Is Nothing Then Tabla.ImportRow(Fila)
+        Next
+        Return Tabla
+    End Function
+
+    ''' <summary>
+    ''' The terminal's direct payment mode (Pago_Directo).
+    ''' </summary>
+    Public ReadOnly Property ModoPagosDirectos As CapaUtil.ModTiposTpv.PagosDirectos
+        Get
+            If _terminalSettings Is Nothing OrElse _terminalSettings.IsNull("Pago_Directo") Then Return CType(0, CapaUtil.ModTiposTpv.PagosDirectos)
+            Return CType(CShort(_terminalSettings.Pago_Directo), CapaUtil.ModTiposTpv.PagosDirectos)
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The external table being charged and the series its payments go to.
+    ''' </summary>
+    Public Property MesaExternaId As Decimal
+    Public Property MesaExternaSerieAAsignarPagos As String = ""
+
+    ''' <summary>
+    ''' True when the delivery-note series exists.
+    ''' </summary>
+    Public Function ExisteSerieAlbaranes(ByVal Serie As String) As Boolean
+        Return _series.Series.FindBySerie(Serie) IsNot Nothing
+    End Function
+
+    ''' <summary>
+    ''' True when the terminal makes delivery notes: it has a delivery-note series.
+    ''' </summary>
+    Public ReadOnly Property GestionAlbaranesActiva As Boolean
+        Get
+            Return _terminalSettings IsNot Nothing AndAlso Not _terminalSettings.IsNull("Serie_Albaranes") AndAlso _terminalSettings.Serie_Albaranes.Trim <> ""
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when the series takes no delivery notes, so its sales must be invoiced.
+    ''' </summary>
+    Public Function SerieRequiereFacturar(ByVal Serie As String) As Boolean
+        Dim Fila As Global.CapaDatos.DsSeries.SeriesRow = _series.Series.FindBySerie(Serie)
+        Return Fila IsNot Nothing AndAlso Not Fila.IsNull("Serie_Bloqueada_Para_Albaranes_Venta") AndAlso Fila.Serie_Bloqueada_Para_Albaranes_Venta
+    End Function
+
+    ''' <summary>
+    ''' True when the second document is printed for the sale: it is active, the sale reaches its
+    ''' amount and Hora falls within its hours.
+    ''' </summary>
+    Public Function DebeImprimirVale(ByVal Documento As DocumentoVenta, ByVal Hora As Date) As Boolean
+        If _secondDocumentConfig Is Nothing OrElse _secondDocumentConfig.IsNull("Activar") OrElse Not _secondDocumentConfig.Activar Then Return False
+        If Not _secondDocumentConfig.IsNull("Importe") AndAlso Documento.Cabecera.Total_Con_Propina < _secondDocumentConfig.Importe Then Return False
+        If Not _secondDocumentConfig.IsNull("HoraIni") AndAlso Not _secondDocumentConfig.IsNull("HoraFin") Then
+            Dim Momento As TimeSpan = Hora.TimeOfDay
+            If Momento < _secondDocumentConfig.HoraIni.TimeOfDay OrElse Momento > _secondDocumentConfig.HoraFin.TimeOfDay Then Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The public relations person, Nothing when the code does not exist.
+    ''' </summary>
+    Public Function ObtenerRelacionPublica(ByVal Codigo As Decimal) As Global.CapaDatos.DsRelacionesPublicas.Relaciones_PublicasRow
+        Dim Fila As Global.CapaDatos.DsRelacionesPublicas.Relaciones_PublicasRow = _publicRelations.Relaciones_Publicas.FindByCodigo(Codigo)
+        If Fila Is Nothing AndAlso Codigo <> 0 Then
+            Using ta As New CapaUtil.zTableAdapter
+                ta.FillConParametros(_publicRelations.Relaciones_Publicas, "*", "Relaciones_Publicas", "Codigo = @Codigo",
+                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Codigo)}, "", True, False)
+            End Using
+            Fila = _publicRelations.Relaciones_Publicas.FindByCodigo(Codigo)
+        End If
+        Return Fila
+    End Function
+
+    ''' <summary>
+    ''' The terminal's auxiliary (kitchen) printer in position Impresora, Nothing when it has none.
+    ''' A handheld takes a salon's configuration when the terminal says so.
+    ''' </summary>
+    Public Function ObtenerImpresoraAuxiliar(ByVal Impresora As Integer, ByVal Terminal As Decimal, ByVal EsHandy As Boolean) As Global.CapaDatos.DsTerminales.Terminales_Impresoras_AuxiliaresRow
+        Dim Tabla As New Global.CapaDatos.DsTerminales.Terminales_Impresoras_AuxiliaresDataTable
+        Using ta As New CapaUtil.zTableAdapter
+            ta.FillConParametros(Tabla, "*", "Terminales_Impresoras_Auxiliares", "Codigo = @Codigo AND Linea = @Linea",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Terminal), New SqlClient.SqlParameter("@Linea", Impresora)}, "Salon", True)
+        End Using
+        Dim SalonesParaHandy As Boolean = EsHandy AndAlso _terminalSettings IsNot Nothing AndAlso Not _terminalSettings.IsNull("Utilizar_Conf_ImpAux_DeSalones_Para_Handys") AndAlso
+                                          _terminalSettings.Utilizar_Conf_ImpAux_DeSalones_Para_Handys
+        For Each Fila As Global.CapaDatos.DsTerminales.Terminales_Impresoras_AuxiliaresRow In Tabla.Select("", "Salon")
+            If SalonesParaHandy = (Not Fila.IsNull("Salon") AndAlso Fila.Salon <> 0) Then Return Fila
+        Next
+        Return If(Tabla.Count > 0, Tabla(0), Nothing)
+    End Function
+
+#End Region
+
+    ''' <summary>
+    ''' The payment gateway type of the payment method as text, "" when it goes through none.
+    ''' </summary>
+    Public Function GetSerializedPayment(ByVal Codigo As Decimal) As String
+        Dim Fila As Global.CapaDatos.DsParametrosTpv.FormasDePagoRow = ObtenerFormaPago(Codigo, True)
+        If Fila Is Nothing OrElse Fila.IsNull("Tipo_Pasarela") OrElse CDec(Fila("Tipo_Pasarela")) = 0 Then Return ""
+        Return CDec(Fila("Tipo_Pasarela")).ToString(Globalization.CultureInfo.InvariantCulture)
+    End Function
+
 End Class

@@ -1,5 +1,5 @@
 Imports CapaDatos.DsDepartamentosTerminales
-Imports CapaDatos.VatDataSet
+Imports CapaDatos.DsIva
 Imports CapaDatos.DsSeriesTpv
 Imports CapaDatos.DsTerminales
 
@@ -26,6 +26,17 @@ Public MustInherit Class TerminalSeriesBase
     Protected MustOverride Function ValidateSetup(TerminalesSeries As TerminalesSeriesDataTable, Series As SeriesTpvDataTable, LineasDepartamentos As DepartamentosTerminales_LineasDataTable) As Boolean
     Public MustOverride Function BuildSeriesCode(Valor As String) As String
     Public MustOverride Function FormatSeriesLabel(Valor As String) As String
+
+    ''' <summary>
+    ''' Takes the terminal's series, the series table and the department lines, and lets the
+    ''' series type find its own rows; False when it has no valid series.
+    ''' </summary>
+    Public Function Preparar(ByVal TerminalesSeries As TerminalesSeriesDataTable, ByVal Series As SeriesTpvDataTable, ByVal LineasDepartamentos As DepartamentosTerminales_LineasDataTable) As Boolean
+        _terminalSeriesTable = TerminalesSeries
+        _seriesTable = Series
+        _departmentLinesTable = LineasDepartamentos
+        Return ValidateSetup(TerminalesSeries, Series, LineasDepartamentos)
+    End Function
 
     ''' <summary>
     ''' The series the terminal uses for a movement type, "" when it has none.
