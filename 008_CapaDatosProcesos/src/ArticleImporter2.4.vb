@@ -526,9 +526,9 @@ Partial Public Class ArticleImporter2
                     If FRDF(5).Trim = "" Then
                         ' The town name comes from field 5. When that field is blank, a default
                         ' text built from the postcode is used.
-                        NuP.DTCma.Poblacion = String.Format(Traduc(7830), FRDF(4))
+                        NuP.Cabecera.Poblacion = String.Format(Traduc(7830), FRDF(4))
                     Else
-                        NuP.DTCma.Poblacion = FRDF(5).Trim
+                        NuP.Cabecera.Poblacion = FRDF(5).Trim
                     End If
                     NuP.RellenaNulosCabecera()
                     If NuP.Grabar(False, True, True, True) Then

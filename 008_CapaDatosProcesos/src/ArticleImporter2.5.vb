@@ -227,9 +227,9 @@ Partial Public Class ArticleImporter2
                         If campos(3).Trim <> "" Then
                             btPobProv.Nuevo(campos(3))
                             If campos(4).Trim = "" Then
-                                btPobProv.dtPob.Poblacion = String.Format(Traduc(7830), campos(3))
+                                btPobProv.Cabecera.Poblacion = String.Format(Traduc(7830), campos(3))
                             Else
-                                btPobProv.dtPob.Poblacion = campos(4).Trim
+                                btPobProv.Cabecera.Poblacion = campos(4).Trim
                             End If
                             btPobProv.RellenaNulosCabecera()
                             If btPobProv.Grabar(False, True, True, True) Then
@@ -513,9 +513,9 @@ Partial Public Class ArticleImporter2
                         If campos(3).Trim <> "" Then
                             btPob.Nuevo(campos(3))
                             If campos(4).Trim = "" Then
-                                btPob.dtPob.Poblacion = String.Format(Traduc(7830), campos(3))
+                                btPob.Cabecera.Poblacion = String.Format(Traduc(7830), campos(3))
                             Else
-                                btPob.dtPob.Poblacion = campos(4).Trim
+                                btPob.Cabecera.Poblacion = campos(4).Trim
                             End If
                             btPob.RellenaNulosCabecera()
                             If btPob.Grabar(False, True, True, True) Then

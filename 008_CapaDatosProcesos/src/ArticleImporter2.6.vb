@@ -288,9 +288,9 @@ Partial Public Class ArticleImporter2
                                 If y(6).Trim = "" Then 'poblacion
                                     ' A blank town name is replaced by text from Traduc(7830)
                                     ' built with the postal code.
-                                    Poblacion.Grava.Poblacion = String.Format(Traduc(7830), y(5))
+                                    Poblacion.Cabecera.Poblacion = String.Format(Traduc(7830), y(5))
                                 Else
-                                    Poblacion.Grava.Poblacion = y(6)
+                                    Poblacion.Cabecera.Poblacion = y(6)
                                 End If
                                 Poblacion.RellenaNulosCabecera()
                                 ' The cached row is added only after a successful save. A code
@@ -338,7 +338,7 @@ Partial Public Class ArticleImporter2
                             drZona = dtZonas.FindByCodigo(1)
                             If drZona Is Nothing Then
                                 zona.Nuevo(1)
-                                zona.Grava.Descripcion = Traduc(7941)
+                                zona.Cabecera.Descripcion = Traduc(7941)
                                 zona.RellenaNulosCabecera()
 
                                 'grabar

@@ -358,11 +358,11 @@ Siguiente:
         ' overwritten.
         If Not ocClienteSDOGastro_Previo_A_Grabar.Leer(99) Then
             ocClienteSDOGastro_Previo_A_Grabar.Nuevo(99)
-            ocClienteSDOGastro_Previo_A_Grabar.akkz.Descripcion = Traducs.Traducs.Traduc(11928)
+            ocClienteSDOGastro_Previo_A_Grabar.Cabecera.Descripcion = Traducs.Traducs.Traduc(11928)
 
-            ocClienteSDOGastro_Previo_A_Grabar.akkz.Tipo_Oferta = 1
-            ocClienteSDOGastro_Previo_A_Grabar.akkz.Tipo_Precio_Oferta = 1
-            ocClienteSDOGastro_Previo_A_Grabar.akkz.Dto_Oferta = 0
+            ocClienteSDOGastro_Previo_A_Grabar.Cabecera.Tipo_Oferta = 1
+            ocClienteSDOGastro_Previo_A_Grabar.Cabecera.Tipo_Precio_Oferta = 1
+            ocClienteSDOGastro_Previo_A_Grabar.Cabecera.Dto_Oferta = 0
             If Not ocClienteSDOGastro_Previo_A_Grabar.Grabar() Then
                 ImportClients = ocClienteSDOGastro_Previo_A_Grabar.CadenaExcepcion
                 Exit Function

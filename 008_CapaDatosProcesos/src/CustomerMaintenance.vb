@@ -404,8 +404,8 @@ Partial Public Class CustomerMaintenance
             If CustomerRow.Codigo_Postal_Envio <> "" Then
                 Dim nomp As New PopulationRecord
                 If nomp.Leer(CustomerRow.Codigo_Postal_Envio) = True Then
-                    CustomerRow.Poblacion_Envio = nomp.Data.Poblacion
-                    CustomerRow.Provincia_Envio = nomp.Data.Provincia
+                    CustomerRow.Poblacion_Envio = nomp.Cabecera.Poblacion
+                    CustomerRow.Provincia_Envio = nomp.Cabecera.Provincia
                 End If
             Else
                 ' Only the postcode is copied here. Town and province fall back to the main
@@ -1076,6 +1076,32 @@ Partial Public Class CustomerMaintenance
             End If
         End Using
         Return True
+    End Function
+
+    ''' <summary>
+    ''' The customer's billing zone (Zona); a customer without one, or unknown, is in zone 1, the
+    ''' one whose sales bear VAT.
+    ''' </summary>
+    Public Shared Function GetZonaFiscal(ByVal Codigo As Decimal) As Decimal
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = ObtenerCliente(Codigo)
+        If Fila Is Nothing OrElse IsDBNull(Fila("Zona")) OrElse CDec(Fila("Zona")) = 0 Then Return 1D
+        Return CDec(Fila("Zona"))
+    End Function
+
+    ''' <summary>
+    ''' The customer who wears the wristband: its code (0 when none), the local identifier of its
+    ''' prepaid cards, and whether it holds such a card.
+    ''' </summary>
+    Public Shared Function agng(ByVal CodigoPulsera As String) As (Decimal, String, Boolean)
+        If String.IsNullOrEmpty(CodigoPulsera) Then Return (0D, "", False)
+        Dim Tabla As New CapaDatos.DsClientes.ClientesDataTable
+        Using ta As New CapaUtil.zTableAdapter
+            ta.FillConParametros(Tabla, "*", "Clientes", "Codigo_Pulsera = @Pulsera", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Pulsera", CodigoPulsera)}, "Codigo", True)
+        End Using
+        If Tabla.Rows.Count = 0 Then Return (0D, "", False)
+        Dim Fila As CapaDatos.DsClientes.ClientesRow = Tabla(0)
+        Dim Local As String = If(IsDBNull(Fila("Numero_Identificacion_Local_TarjetasPrepago")), "", CStr(Fila("Numero_Identificacion_Local_TarjetasPrepago")).Trim)
+        Return (Fila.Codigo, Local, Local <> "")
     End Function
 
 #End Region

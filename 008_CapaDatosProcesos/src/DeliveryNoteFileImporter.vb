@@ -469,7 +469,7 @@ Partial Public Class DeliveryNoteFileImporter
 
             ' The series being blocked for delivery notes is checked here and reported again
             ' through the -2 result below.
-            If SeriesChecker.IsSeriesBlocked(series, SeriesChecker.TipoDoc.Albaranes) Then
+            If SeriesChecker.SerieBloqueada(series, SeriesChecker.TipoDoc.Albaranes) Then
                 messages = messages & String.Format("LA SERIE {0} ESTÁ BLOQUEADA PARA LOS ALBARANES DE VENTA.", series) & vbCrLf
                 hasErrors = True
                 Exit Sub

@@ -135,7 +135,7 @@ Public Class DocumentSalesQuery
         Next
 
         Dim dsEmpleados As EmployeesQuery = moEmpleados.lez(liEmpleados, False)
-        dsEmpleados.__n56b1b445ab45c1c1c7dfb72f()
+        dsEmpleados.GetStatus()
 
         ' Payment methods are loaded in full, independent of the documents found.
         Dim dsFormasPagos As TenderListCommand = moFormasPago.lfb()
@@ -279,7 +279,7 @@ Public Class DocumentSalesQuery
         ' The total passed here comes from the unpaged count, while the data set holds only the
         ' requested page.
         Return New PosDocumentsLoader(dsDocumentos,
-                                      dsEmpleados.__n131650c50f7f051204527ec2(),
+                                      dsEmpleados.GetData(),
                                       dsFormasPagos.__n131650c50f7f051204527ec2(),
                                       lnTotalDocumentos,
                                       liConfFpagoTypes)

@@ -365,6 +365,17 @@ Partial Public Class EmployeeMaintenance
 
 #Region "Consultas de empleados"
 
+    ''' <summary>
+    ''' True when the employee read has option Opcion on among its permissions (NuevosPermisos).
+    ''' </summary>
+    Public Function IsOptionEnabled(ByVal Opcion As SyncOptionsC.SyncOptionsCKind) As Boolean
+        If EmployeeRow Is Nothing OrElse EmployeeRow.IsNull("NuevosPermisos") Then Return False
+        Dim Opciones As New SyncOptionsC
+        Opciones.Label = EmployeeRow.NuevosPermisos
+        Return Opciones.IsOptionEnabled(Opcion)
+    End Function
+
+
     Private Shared Function LeerEmpleados(ByVal Filtro As String, ByVal Valor As Object) As CapaDatos.DsCamareros.CamarerosDataTable
         Dim Tabla As New CapaDatos.DsCamareros.CamarerosDataTable
         Using ta As New CapaUtil.zTableAdapter

@@ -359,7 +359,7 @@ Partial Public Class OrderHeaderValidator
                 End If
                 Dim rp As New CommissionCalculator(False, False)
                 If rp.Leer(drLinea.Representante) Then
-                    drLinea.Nombre_Representante = rp.drRepresentante.Nombre
+                    drLinea.Nombre_Representante = rp.DatosRepresentante.Nombre
                 Else
                     MensajeError = Traduc(5910) 'Representante no vàlido.
                 End If

@@ -84,12 +84,12 @@ Partial Public Class PlanningBooker
             End If
 
             Dim lintEmployee As Integer
-            ' The employee is changed only when the email resolves with status badh.tlt. Otherwise
+            ' The employee is changed only when the email resolves with status EmployeeQueryKindZero. Otherwise
             ' lintEmployee stays 0 and the current CodEmpleado is kept.
             Dim lEmployeeRoot As EmployeeQuery = zDocumentPrinter.lez(pwcService.EmployeeEmail)
             lintEmployee = 0
-            If lEmployeeRoot.__n56b1b445ab45c1c1c7dfb72f = EmployeeQuery.badh.tlt Then
-                lintEmployee = lEmployeeRoot.__n131650c50f7f051204527ec2.Id
+            If lEmployeeRoot.GetStatus() = EmployeeQuery.EmployeeQueryKind.EmployeeQueryKindZero Then
+                lintEmployee = lEmployeeRoot.GetData().Id
             End If
 
             ' Constraints are off while the key columns are rewritten one at a time, so

@@ -1165,20 +1165,20 @@ Partial Public Class SalesNoteMaintenance
                         CabeceraActual.Fax_Delegacion = ""
                     Else
                         CabeceraActual.Nombre_Delegacion = Traducs.Traducs.Traduc(5909)
-                        CabeceraActual.Direccion1_Delegacion = ClienteActual.DatosFiscales.Direccion
-                        CabeceraActual.Direccion2_Delegacion = ClienteActual.DatosFiscales.Direccion2
+                        CabeceraActual.Direccion1_Delegacion = ClienteActual.CustomerRow.Direccion
+                        CabeceraActual.Direccion2_Delegacion = ClienteActual.CustomerRow.Direccion2
 
-                        CabeceraActual.CP_Delegacion = ClienteActual.DatosFiscales.Codigo_Postal
-                        CabeceraActual.Poblacion_Delegacion = ClienteActual.DatosFiscales.Poblacion
-                        CabeceraActual.Provincia_Delegacion = ClienteActual.DatosFiscales.Provincia
-                        CabeceraActual.EMail_Delegacion = ClienteActual.DatosFiscales.E_Mail
+                        CabeceraActual.CP_Delegacion = ClienteActual.CustomerRow.Codigo_Postal
+                        CabeceraActual.Poblacion_Delegacion = ClienteActual.CustomerRow.Poblacion
+                        CabeceraActual.Provincia_Delegacion = ClienteActual.CustomerRow.Provincia
+                        CabeceraActual.EMail_Delegacion = ClienteActual.CustomerRow.E_Mail
 
-                        CabeceraActual.Agencia_Transporte = ClienteActual.DatosFiscales.Codigo_Agencia_Transporte
-                        CabeceraActual.Telefono1_Delegacion = ClienteActual.DatosFiscales.Tel_Fijo
-                        CabeceraActual.Telefono2_Delegacion = ClienteActual.DatosFiscales.Telefono2
+                        CabeceraActual.Agencia_Transporte = ClienteActual.CustomerRow.Codigo_Agencia_Transporte
+                        CabeceraActual.Telefono1_Delegacion = ClienteActual.CustomerRow.Tel_Fijo
+                        CabeceraActual.Telefono2_Delegacion = ClienteActual.CustomerRow.Telefono2
 
-                        CabeceraActual.TelefonoMovil_Delegacion = ClienteActual.DatosFiscales.Tel_Movil
-                        CabeceraActual.Fax_Delegacion = ClienteActual.DatosFiscales.Fax
+                        CabeceraActual.TelefonoMovil_Delegacion = ClienteActual.CustomerRow.Tel_Movil
+                        CabeceraActual.Fax_Delegacion = ClienteActual.CustomerRow.Fax
                     End If
 
                 End If
@@ -1476,7 +1476,7 @@ Partial Public Class SalesNoteMaintenance
                         End If
 
                         If SerieActual.Iva_Articulo_o_Iva_Cliente_Ventas = 2 Then
-                            CodigoIVA = ClienteActual.DatosFiscales.Codigo_Iva
+                            CodigoIVA = ClienteActual.CustomerRow.Codigo_Iva
                         End If
 
                         If SerieActual.Iva_Articulo_o_Iva_Cliente_Ventas = 3 Then

@@ -279,7 +279,7 @@ Public Class SalesReports2
 					RetFrom = 0
 					' The retention is taken here and stamped on every row created below, before
 					' aba is reused for the commission rate.
-					aba = Comisiones.ajhi.Retencion
+					aba = Comisiones.DatosRepresentante.Retencion
 					Vga = CapaUtil.zDatos.CrearTablaEdicion(Vbr, "Representante = " & MAtRepresentantes(Rp), "Serie,Num_Albaran")
 					For Each Vrab In Vga
 						' Collects the distinct delivery notes of this representative. Vga is
@@ -343,7 +343,7 @@ Public Class SalesReports2
 								aba = Comisiones.ajhm(Vrac.CodFamilia, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
 							End If
 							If aba = 0 Then
-								aba = Comisiones.ajhl(Vrac.Articulo, FamDec, Comisiones.ajhi.Comision)
+								aba = Comisiones.ajhl(Vrac.Articulo, FamDec, Comisiones.DatosRepresentante.Comision)
 							End If
 
 							For Each Vaj In Vai
@@ -434,7 +434,7 @@ Public Class SalesReports2
 			For Rp As Integer = 0 To NumRepresentantes
 				If Comisiones.Leer(MAtRepresentantes(Rp)) Then
 					RetFrom = 0
-					aba = Comisiones.ajhi.Retencion
+					aba = Comisiones.DatosRepresentante.Retencion
 					Vga = CapaUtil.zDatos.CrearTablaEdicion(Vbr, "Representante = " & MAtRepresentantes(Rp), "")
 					' The table is created unsorted, so this sorted row array drives both the note
 					' list and the row creation.
@@ -490,7 +490,7 @@ Public Class SalesReports2
 								aba = Comisiones.ajhm(Vrac.CodFamilia, FamDec, Vrac.Codigo_Cliente, MAtRepresentantes(Rp))
 							End If
 							If aba = 0 Then
-								aba = Comisiones.ajhl(Vrac.Articulo, FamDec, Comisiones.ajhi.Comision)
+								aba = Comisiones.ajhl(Vrac.Articulo, FamDec, Comisiones.DatosRepresentante.Comision)
 							End If
 
 							For Each Vaj In Vai

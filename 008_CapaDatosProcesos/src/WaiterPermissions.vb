@@ -101,4 +101,33 @@ Public Class WaiterPermissions
 
         Return False
     End Function
+    ''' <summary>
+    ''' The signed-in waiter's row, read again from the database with Releer; Nothing when no
+    ''' waiter has been read.
+    ''' </summary>
+    Public Shared Function Obtener(ByVal Releer As Boolean) As CapaDatos.DsCamareros.CamarerosRow
+        If Releer AndAlso waiterRow IsNot Nothing Then
+            Dim Empleado As New EmployeeMaintenance(False, False)
+            If Empleado.Leer(waiterRow.Codigo) Then waiterRow = Empleado.EmployeeRow
+        End If
+        Return waiterRow
+    End Function
+
+    ''' <summary>
+    ''' The signed-in waiter's code, 0 when none is.
+    ''' </summary>
+    Public Shared Function ObtenerEmpleadoActual() As Decimal
+        If Not dataRead OrElse waiterRow Is Nothing Then Return 0D
+        Return waiterRow.Codigo
+    End Function
+
+    ''' <summary>
+    ''' The licence check of the automatic reports of the terminals TerminalInicial to
+    ''' TerminalFinal: "" when they may print them, else the reason. No file holds the licences of
+    ''' this option, so the terminals never hold it.
+    ''' </summary>
+    Public Shared Function LicenciasImpresionesAutomaticas(ByVal Tipo As String, ByVal TerminalInicial As Decimal, ByVal TerminalFinal As Decimal) As String
+        Return String.Format("LOS TERMINALES {0} A {1} NO TIENEN LICENCIA DE IMPRESIÓN AUTOMÁTICA DE INFORMES.", TerminalInicial, TerminalFinal)
+    End Function
+
 End Class
