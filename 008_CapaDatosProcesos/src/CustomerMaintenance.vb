@@ -854,7 +854,8 @@ Partial Public Class CustomerMaintenance
     End Sub
 
     ''' <summary>
-    ''' How an order document is entered: the editing modes and where articles are asked for.
+    ''' How an order document is entered: the editing modes, where articles are asked for and
+    ''' where its prices come from (tariff, profile, agreed prices or the cheapest).
     ''' </summary>
     Public Enum OrderFlowKind
         NoPedir = 0
@@ -868,6 +869,10 @@ Partial Public Class CustomerMaintenance
         GestionarComoTiendaLibre = 8
         Industrial = 9
         Tienda = 10
+        Tarifa = 11
+        Perfil = 12
+        PreciosPactados = 13
+        MasEconomico = 14
     End Enum
 
     ''' <summary>
