@@ -636,19 +636,16 @@ Partial Public Class PosTerminalConfig
     ''' none.
     ''' </summary>
     Public Function rir(ByVal TyC As CapaUtil.ModTiposTpv.TallaColorCopa) As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow
-        Dim Tabla As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosDataTable = _posParameters.Tpv_ArticulosTyCPrecios
-        Dim Fila As Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow = Tabla.FindByArticuloD1D2D3(TyC.PLU, TyC.NumD1, TyC.NumD2, TyC.NumD3)
-        If Fila Is Nothing Then
-            Using ta As New CapaUtil.zTableAdapter
-                ta.FillConParametros(Tabla, "Articulo, D1, D2, D3, PVP1, PVP2, PVP3, PVP4, PVP5", "Articulos_TyC",
-                                     "Articulo = @Articulo AND D1 = @D1 AND D2 = @D2 AND D3 = @D3",
-                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", TyC.PLU), New SqlClient.SqlParameter("@D1", TyC.NumD1),
-                                                                                New SqlClient.SqlParameter("@D2", TyC.NumD2), New SqlClient.SqlParameter("@D3", TyC.NumD3)},
-                                     "", True, False)
-            End Using
-            Fila = Tabla.FindByArticuloD1D2D3(TyC.PLU, TyC.NumD1, TyC.NumD2, TyC.NumD3)
-        End If
-        Return Fila
+        Dim Tabla As New Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosDataTable
+        Using ta As New CapaUtil.zTableAdapter
+            ta.FillConParametros(Tabla, "D1, D2, D3, PVP1, PVP2, PVP3, PVP4, PVP5", "Articulos_TyC",
+                                 "Articulo = @Articulo AND D1 = @D1 AND D2 = @D2 AND D3 = @D3",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", TyC.PLU), New SqlClient.SqlParameter("@D1", TyC.NumD1),
+                                                                            New SqlClient.SqlParameter("@D2", TyC.NumD2), New SqlClient.SqlParameter("@D3", TyC.NumD3)},
+                                 "", True)
+        End Using
+        If Tabla.Rows.Count = 0 Then Return Nothing
+        Return CType(Tabla.Rows(0), Global.CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow)
     End Function
 
     ''' <summary>
