@@ -617,6 +617,18 @@ End Class
 
 Partial Public Class ProductDateRuleChecker
     Inherits CapaUtil.zMantenimiento
+
+    ' Typed view of the lot profile held (Lotes_Perfiles): which lot data its products ask for.
+    Public ProductFlags As CapaDatos_Stocks.DsLotesPerfiles.Lotes_PerfilesRow
+
+    Public Sub New()
+        MyBase.New(0)
+        EnlaceCabecera(New CapaDatos_Stocks.DsLotesPerfiles.Lotes_PerfilesDataTable)
+    End Sub
+
+    Protected Overrides Sub EnlaceTipadoCabecera(ByRef dr As DataRow)
+        ProductFlags = dr
+    End Sub
     Protected Overrides Sub CalcularCampoCabecera(ByRef Columna As DataColumn, ByRef dr As DataRow)
         If Me.PuedoValidar(dr, Columna, Traducs.Traducs.Traduc(8057), {"Fecha_Caducidad", "Caducidad"}) Then
             ' The six pair checks from here to 595 cover every pair among Fecha_Caducidad,

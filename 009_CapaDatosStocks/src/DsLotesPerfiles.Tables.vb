@@ -503,6 +503,8 @@ Partial Public Class DsLotesPerfiles
             MyBase.Columns.Add(Me.columnDescripcion_Pregunta_Extensa)
             Me.columnRuta_Fichero_Anexo = New Global.System.Data.DataColumn("Ruta_Fichero_Anexo", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnRuta_Fichero_Anexo)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnPerfil}, true))
+            Me.columnPerfil.AllowDBNull = false
         End Sub
 
         Public Function NewLotes_PerfilesRow() As Lotes_PerfilesRow
