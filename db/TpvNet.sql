@@ -333,6 +333,13 @@ CREATE TABLE [dbo].[AlbaranesVenta_Sublineas_TyC] (
 )
 GO
 
+CREATE TABLE [dbo].[Almacenes] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Almacenes] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Anulaciones] (
     [Terminal] decimal(5, 0) NOT NULL,
     [Fecha] datetime NOT NULL,
@@ -4174,6 +4181,12 @@ CREATE TABLE [dbo].[Fabricacion_Cabecera] (
 )
 GO
 
+CREATE TABLE [dbo].[Fabricaciones_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    CONSTRAINT [PK_Fabricaciones_Cabecera] PRIMARY KEY ([Fecha])
+)
+GO
+
 CREATE TABLE [dbo].[Fabricaciones_Lineas] (
     [Fecha] datetime NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -4540,6 +4553,14 @@ CREATE TABLE [dbo].[FacturasVenta_Vto] (
     [Cuenta_Bancaria] varchar(255) NULL,
     [Referencia] varchar(255) NULL,
     CONSTRAINT [PK_FacturasVenta_Vto] PRIMARY KEY ([Linea], [Num_Factura], [Serie])
+)
+GO
+
+CREATE TABLE [dbo].[Familias] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Familia_ZensalixAlimentacio] decimal(6, 0) NULL,
+    CONSTRAINT [PK_Familias] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -5022,6 +5043,12 @@ CREATE TABLE [dbo].[Lotes_Perfiles] (
     [Descripcion_Pregunta_Extensa] varchar(255) NULL,
     [Ruta_Fichero_Anexo] bit NULL,
     CONSTRAINT [PK_Lotes_Perfiles] PRIMARY KEY ([Perfil])
+)
+GO
+
+CREATE TABLE [dbo].[Lotes_Traspasos_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    CONSTRAINT [PK_Lotes_Traspasos_Cabecera] PRIMARY KEY ([Fecha])
 )
 GO
 
@@ -6995,6 +7022,16 @@ CREATE TABLE [dbo].[Reservas_Rapidas] (
 )
 GO
 
+CREATE TABLE [dbo].[ResumenVentas_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Actualizado_Todo] bit NULL,
+    [Fecha_Ultima_Actualizacion] datetime NULL,
+    [Fecha_Ultima_Desactualizacion] datetime NULL,
+    CONSTRAINT [PK_ResumenVentas_Cabecera] PRIMARY KEY ([Fecha], [Terminal])
+)
+GO
+
 CREATE TABLE [dbo].[ResumenVentas_Lineas] (
     [Fecha] datetime NOT NULL,
     [Terminal] decimal(5, 0) NOT NULL,
@@ -7269,6 +7306,12 @@ CREATE TABLE [dbo].[Stock_Utilidades] (
 )
 GO
 
+CREATE TABLE [dbo].[StockInicial_Cabecera] (
+    [Almacen] decimal(6, 0) NOT NULL,
+    CONSTRAINT [PK_StockInicial_Cabecera] PRIMARY KEY ([Almacen])
+)
+GO
+
 CREATE TABLE [dbo].[StockInicial_Lineas] (
     [Almacen] decimal(6, 0) NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -7294,6 +7337,22 @@ CREATE TABLE [dbo].[StockInicial_Sublineas_TyC] (
     [D3] decimal(5, 0) NOT NULL,
     [Uds] decimal(14, 5) NULL,
     CONSTRAINT [PK_StockInicial_Sublineas_TyC] PRIMARY KEY ([Almacen], [Cod_Articulo], [D1], [D2], [D3], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[StockLotes_Lineas] (
+    [Articulo] decimal(13, 0) NOT NULL,
+    [Lote] varchar(255) NOT NULL,
+    [Almacen] decimal(6, 0) NOT NULL,
+    [UdsStock] decimal(14, 5) NULL,
+    CONSTRAINT [PK_StockLotes_Lineas] PRIMARY KEY ([Almacen], [Articulo], [Lote])
+)
+GO
+
+CREATE TABLE [dbo].[SubFamilias] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_SubFamilias] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -8451,6 +8510,12 @@ CREATE TABLE [dbo].[Transferencias_Lineas_SEPA] (
 )
 GO
 
+CREATE TABLE [dbo].[TraspasoAlmacenes_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    CONSTRAINT [PK_TraspasoAlmacenes_Cabecera] PRIMARY KEY ([Fecha])
+)
+GO
+
 CREATE TABLE [dbo].[TraspasoAlmacenes_Lineas] (
     [Fecha] datetime NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -8552,6 +8617,15 @@ CREATE TABLE [dbo].[Vales] (
     [Codigo_Empleado] decimal(6, 0) NULL,
     [Codigo_Turno] decimal(1, 0) NULL,
     CONSTRAINT [PK_Vales] PRIMARY KEY ([Numero], [Terminal])
+)
+GO
+
+CREATE TABLE [dbo].[Ventas_Movimientos_Stock] (
+    [Fecha] datetime NOT NULL,
+    [Almacen] decimal(6, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NOT NULL,
+    [Uds] decimal(14, 5) NULL,
+    CONSTRAINT [PK_Ventas_Movimientos_Stock] PRIMARY KEY ([Almacen], [Articulo], [Fecha])
 )
 GO
 
@@ -9465,4 +9539,20 @@ CREATE TABLE [dbo].[Documentos_Cabecera] (
     [Nombre_Fiscal_Largo] varchar(255) NULL,
     CONSTRAINT [PK_Documentos_Cabecera] PRIMARY KEY ([Serie], [Numero])
 )
+GO
+
+-- Size and colour stock per warehouse with the article's limits, family, department and barcode,
+-- read by the TyC replenishment listing (StockSummaryBuilder.BuildReplenishmentTable).
+CREATE VIEW [dbo].[VistaReposicionTyC] AS
+SELECT Articulos_TyC_Stock.Almacen, Articulos_TyC_Stock.Articulo, Articulos.Descripcion,
+    Articulos_TyC_Stock.D1, Articulos_TyC_Stock.D2, Articulos_TyC_Stock.D3,
+    Articulos_TyC.CodigoAlternativo AS Expr1, CAST(Articulos_TyC.CodigoAlternativoBDP AS varchar(255)) AS Expr2,
+    Articulos.Descripcion AS Expr3, Articulos_TyC_Stock.SA, Articulos_TyC_Stock.Stock_Minimo,
+    Articulos_TyC_Stock.Stock_Maximo, Articulos.Proveedor_Por_Defecto, Articulos.CodFamilia,
+    Articulos.Cod_Depto_Venta, Articulos.Articulo_TyC, Articulos.Articulo_Inactivo
+FROM Articulos_TyC_Stock
+    INNER JOIN Articulos ON Articulos.Codigo = Articulos_TyC_Stock.Articulo
+    LEFT OUTER JOIN Articulos_TyC ON Articulos_TyC.Articulo = Articulos_TyC_Stock.Articulo
+        AND Articulos_TyC.D1 = Articulos_TyC_Stock.D1 AND Articulos_TyC.D2 = Articulos_TyC_Stock.D2
+        AND Articulos_TyC.D3 = Articulos_TyC_Stock.D3
 GO

@@ -9,6 +9,8 @@ Partial Public Class DsFabricaciones
     Private tableFabricaciones_Lineas As Fabricaciones_LineasDataTable
     Private tableFabricaciones_Sublineas As Fabricaciones_SublineasDataTable
 
+    Private tableFabricaciones_Cabecera As Fabricaciones_CabeceraDataTable
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -29,6 +31,13 @@ Partial Public Class DsFabricaciones
     Public ReadOnly Property Fabricaciones_Sublineas() As Fabricaciones_SublineasDataTable
         Get
             Return Me.tableFabricaciones_Sublineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Fabricaciones_Cabecera() As Fabricaciones_CabeceraDataTable
+        Get
+            Return Me.tableFabricaciones_Cabecera
         End Get
     End Property
 
@@ -56,6 +65,12 @@ Partial Public Class DsFabricaciones
                 Me.tableFabricaciones_Sublineas.InitVars
             End If
         End If
+        Me.tableFabricaciones_Cabecera = CType(MyBase.Tables("Fabricaciones_Cabecera"),Fabricaciones_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFabricaciones_Cabecera) Is Nothing) Then
+                Me.tableFabricaciones_Cabecera.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -68,11 +83,15 @@ Partial Public Class DsFabricaciones
         MyBase.Tables.Add(Me.tableFabricaciones_Lineas)
         Me.tableFabricaciones_Sublineas = New Fabricaciones_SublineasDataTable()
         MyBase.Tables.Add(Me.tableFabricaciones_Sublineas)
+        Me.tableFabricaciones_Cabecera = New Fabricaciones_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableFabricaciones_Cabecera)
     End Sub
 
     Public Delegate Sub Fabricaciones_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Fabricaciones_LineasRowChangeEvent)
 
     Public Delegate Sub Fabricaciones_SublineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Fabricaciones_SublineasRowChangeEvent)
+
+    Public Delegate Sub Fabricaciones_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Fabricaciones_CabeceraRowChangeEvent)
 
     Partial Public Class Fabricaciones_LineasDataTable
         Inherits Global.System.Data.TypedTableBase(Of Fabricaciones_LineasRow)
@@ -1229,6 +1248,171 @@ Partial Public Class DsFabricaciones
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class Fabricaciones_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Fabricaciones_CabeceraRow)
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Fabricaciones_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Fabricaciones_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),Fabricaciones_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event Fabricaciones_CabeceraRowChanging As Fabricaciones_CabeceraRowChangeEventHandler
+
+        Public Event Fabricaciones_CabeceraRowChanged As Fabricaciones_CabeceraRowChangeEventHandler
+
+        Public Event Fabricaciones_CabeceraRowDeleting As Fabricaciones_CabeceraRowChangeEventHandler
+
+        Public Event Fabricaciones_CabeceraRowDeleted As Fabricaciones_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddFabricaciones_CabeceraRow(ByVal row As Fabricaciones_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddFabricaciones_CabeceraRow(ByVal Fecha As Date) As Fabricaciones_CabeceraRow
+            Dim rowFabricaciones_CabeceraRow As Fabricaciones_CabeceraRow = CType(Me.NewRow,Fabricaciones_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha}
+            rowFabricaciones_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowFabricaciones_CabeceraRow)
+            Return rowFabricaciones_CabeceraRow
+        End Function
+
+        Public Function FindByFecha(ByVal Fecha As Date) As Fabricaciones_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Fecha}),Fabricaciones_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Fabricaciones_CabeceraDataTable = CType(MyBase.Clone,Fabricaciones_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Fabricaciones_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha}, true))
+            Me.columnFecha.AllowDBNull = false
+        End Sub
+
+        Public Function NewFabricaciones_CabeceraRow() As Fabricaciones_CabeceraRow
+            Return CType(Me.NewRow,Fabricaciones_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Fabricaciones_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Fabricaciones_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Fabricaciones_CabeceraRowChanged(Me, New Fabricaciones_CabeceraRowChangeEvent(CType(e.Row,Fabricaciones_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Fabricaciones_CabeceraRowChanging(Me, New Fabricaciones_CabeceraRowChangeEvent(CType(e.Row,Fabricaciones_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Fabricaciones_CabeceraRowDeleted(Me, New Fabricaciones_CabeceraRowChangeEvent(CType(e.Row,Fabricaciones_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Fabricaciones_CabeceraRowDeleting(Me, New Fabricaciones_CabeceraRowChangeEvent(CType(e.Row,Fabricaciones_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveFabricaciones_CabeceraRow(ByVal row As Fabricaciones_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Fabricaciones_CabeceraRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableFabricaciones_Cabecera As Fabricaciones_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableFabricaciones_Cabecera = CType(Me.Table,Fabricaciones_CabeceraDataTable)
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableFabricaciones_Cabecera.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'Fabricaciones_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFabricaciones_Cabecera.FechaColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class Fabricaciones_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Fabricaciones_CabeceraRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Fabricaciones_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Fabricaciones_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

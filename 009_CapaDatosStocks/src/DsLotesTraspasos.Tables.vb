@@ -8,6 +8,8 @@ Partial Public Class DsLotesTraspasos
 
     Private tableLotes_Traspasos_Lineas As Lotes_Traspasos_LineasDataTable
 
+    Private tableLotes_Traspasos_Cabecera As Lotes_Traspasos_CabeceraDataTable
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -20,6 +22,13 @@ Partial Public Class DsLotesTraspasos
     Public ReadOnly Property Lotes_Traspasos_Lineas() As Lotes_Traspasos_LineasDataTable
         Get
             Return Me.tableLotes_Traspasos_Lineas
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Lotes_Traspasos_Cabecera() As Lotes_Traspasos_CabeceraDataTable
+        Get
+            Return Me.tableLotes_Traspasos_Cabecera
         End Get
     End Property
 
@@ -41,6 +50,12 @@ Partial Public Class DsLotesTraspasos
                 Me.tableLotes_Traspasos_Lineas.InitVars
             End If
         End If
+        Me.tableLotes_Traspasos_Cabecera = CType(MyBase.Tables("Lotes_Traspasos_Cabecera"),Lotes_Traspasos_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableLotes_Traspasos_Cabecera) Is Nothing) Then
+                Me.tableLotes_Traspasos_Cabecera.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -51,9 +66,13 @@ Partial Public Class DsLotesTraspasos
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableLotes_Traspasos_Lineas = New Lotes_Traspasos_LineasDataTable()
         MyBase.Tables.Add(Me.tableLotes_Traspasos_Lineas)
+        Me.tableLotes_Traspasos_Cabecera = New Lotes_Traspasos_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableLotes_Traspasos_Cabecera)
     End Sub
 
     Public Delegate Sub Lotes_Traspasos_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Lotes_Traspasos_LineasRowChangeEvent)
+
+    Public Delegate Sub Lotes_Traspasos_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Lotes_Traspasos_CabeceraRowChangeEvent)
 
     Partial Public Class Lotes_Traspasos_LineasDataTable
         Inherits Global.System.Data.TypedTableBase(Of Lotes_Traspasos_LineasRow)
@@ -485,6 +504,171 @@ Partial Public Class DsLotesTraspasos
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class Lotes_Traspasos_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Lotes_Traspasos_CabeceraRow)
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Lotes_Traspasos_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Lotes_Traspasos_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),Lotes_Traspasos_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event Lotes_Traspasos_CabeceraRowChanging As Lotes_Traspasos_CabeceraRowChangeEventHandler
+
+        Public Event Lotes_Traspasos_CabeceraRowChanged As Lotes_Traspasos_CabeceraRowChangeEventHandler
+
+        Public Event Lotes_Traspasos_CabeceraRowDeleting As Lotes_Traspasos_CabeceraRowChangeEventHandler
+
+        Public Event Lotes_Traspasos_CabeceraRowDeleted As Lotes_Traspasos_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddLotes_Traspasos_CabeceraRow(ByVal row As Lotes_Traspasos_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddLotes_Traspasos_CabeceraRow(ByVal Fecha As Date) As Lotes_Traspasos_CabeceraRow
+            Dim rowLotes_Traspasos_CabeceraRow As Lotes_Traspasos_CabeceraRow = CType(Me.NewRow,Lotes_Traspasos_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha}
+            rowLotes_Traspasos_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowLotes_Traspasos_CabeceraRow)
+            Return rowLotes_Traspasos_CabeceraRow
+        End Function
+
+        Public Function FindByFecha(ByVal Fecha As Date) As Lotes_Traspasos_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Fecha}),Lotes_Traspasos_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Lotes_Traspasos_CabeceraDataTable = CType(MyBase.Clone,Lotes_Traspasos_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Lotes_Traspasos_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha}, true))
+            Me.columnFecha.AllowDBNull = false
+        End Sub
+
+        Public Function NewLotes_Traspasos_CabeceraRow() As Lotes_Traspasos_CabeceraRow
+            Return CType(Me.NewRow,Lotes_Traspasos_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Lotes_Traspasos_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Lotes_Traspasos_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Lotes_Traspasos_CabeceraRowChanged(Me, New Lotes_Traspasos_CabeceraRowChangeEvent(CType(e.Row,Lotes_Traspasos_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Lotes_Traspasos_CabeceraRowChanging(Me, New Lotes_Traspasos_CabeceraRowChangeEvent(CType(e.Row,Lotes_Traspasos_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Lotes_Traspasos_CabeceraRowDeleted(Me, New Lotes_Traspasos_CabeceraRowChangeEvent(CType(e.Row,Lotes_Traspasos_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Lotes_Traspasos_CabeceraRowDeleting(Me, New Lotes_Traspasos_CabeceraRowChangeEvent(CType(e.Row,Lotes_Traspasos_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveLotes_Traspasos_CabeceraRow(ByVal row As Lotes_Traspasos_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Lotes_Traspasos_CabeceraRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableLotes_Traspasos_Cabecera As Lotes_Traspasos_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableLotes_Traspasos_Cabecera = CType(Me.Table,Lotes_Traspasos_CabeceraDataTable)
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableLotes_Traspasos_Cabecera.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'Lotes_Traspasos_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableLotes_Traspasos_Cabecera.FechaColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class Lotes_Traspasos_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Lotes_Traspasos_CabeceraRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Lotes_Traspasos_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Lotes_Traspasos_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

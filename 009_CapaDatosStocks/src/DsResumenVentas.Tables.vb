@@ -12,6 +12,9 @@ Partial Public Class DsResumenVentas
     Private tableVentas_Movimientos_Stock_Lotes As Ventas_Movimientos_Stock_LotesDataTable
     Private tableVentas_Movimientos_Stock_TyC As Ventas_Movimientos_Stock_TyCDataTable
 
+    Private tableResumenVentas_Cabecera As ResumenVentas_CabeceraDataTable
+    Private tableVentas_Movimientos_Stock As Ventas_Movimientos_StockDataTable
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -59,6 +62,20 @@ Partial Public Class DsResumenVentas
         End Get
     End Property
 
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ResumenVentas_Cabecera() As ResumenVentas_CabeceraDataTable
+        Get
+            Return Me.tableResumenVentas_Cabecera
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Ventas_Movimientos_Stock() As Ventas_Movimientos_StockDataTable
+        Get
+            Return Me.tableVentas_Movimientos_Stock
+        End Get
+    End Property
+
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As DsResumenVentas = CType(MyBase.Clone,DsResumenVentas)
         cln.InitVars
@@ -101,6 +118,18 @@ Partial Public Class DsResumenVentas
                 Me.tableVentas_Movimientos_Stock_TyC.InitVars
             End If
         End If
+        Me.tableResumenVentas_Cabecera = CType(MyBase.Tables("ResumenVentas_Cabecera"),ResumenVentas_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableResumenVentas_Cabecera) Is Nothing) Then
+                Me.tableResumenVentas_Cabecera.InitVars
+            End If
+        End If
+        Me.tableVentas_Movimientos_Stock = CType(MyBase.Tables("Ventas_Movimientos_Stock"),Ventas_Movimientos_StockDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVentas_Movimientos_Stock) Is Nothing) Then
+                Me.tableVentas_Movimientos_Stock.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -119,6 +148,10 @@ Partial Public Class DsResumenVentas
         MyBase.Tables.Add(Me.tableVentas_Movimientos_Stock_Lotes)
         Me.tableVentas_Movimientos_Stock_TyC = New Ventas_Movimientos_Stock_TyCDataTable()
         MyBase.Tables.Add(Me.tableVentas_Movimientos_Stock_TyC)
+        Me.tableResumenVentas_Cabecera = New ResumenVentas_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableResumenVentas_Cabecera)
+        Me.tableVentas_Movimientos_Stock = New Ventas_Movimientos_StockDataTable()
+        MyBase.Tables.Add(Me.tableVentas_Movimientos_Stock)
     End Sub
 
     Public Delegate Sub ResumenVentas_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As ResumenVentas_LineasRowChangeEvent)
@@ -130,6 +163,9 @@ Partial Public Class DsResumenVentas
     Public Delegate Sub Ventas_Movimientos_Stock_LotesRowChangeEventHandler(ByVal sender As Object, ByVal e As Ventas_Movimientos_Stock_LotesRowChangeEvent)
 
     Public Delegate Sub Ventas_Movimientos_Stock_TyCRowChangeEventHandler(ByVal sender As Object, ByVal e As Ventas_Movimientos_Stock_TyCRowChangeEvent)
+
+    Public Delegate Sub ResumenVentas_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As ResumenVentas_CabeceraRowChangeEvent)
+    Public Delegate Sub Ventas_Movimientos_StockRowChangeEventHandler(ByVal sender As Object, ByVal e As Ventas_Movimientos_StockRowChangeEvent)
 
     Partial Public Class ResumenVentas_LineasDataTable
         Inherits Global.System.Data.TypedTableBase(Of ResumenVentas_LineasRow)
@@ -1623,6 +1659,10 @@ Partial Public Class DsResumenVentas
             Return cln
         End Function
 
+        Public Function FindByFechaAlmacenArticuloLote(ByVal Fecha As Date, ByVal Almacen As Decimal, ByVal Articulo As Decimal, ByVal Lote As String) As Ventas_Movimientos_Stock_LotesRow
+            Return CType(Me.Rows.Find(New Object() {Fecha, Almacen, Articulo, Lote}),Ventas_Movimientos_Stock_LotesRow)
+        End Function
+
         Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
             Return New Ventas_Movimientos_Stock_LotesDataTable()
         End Function
@@ -1646,6 +1686,7 @@ Partial Public Class DsResumenVentas
             MyBase.Columns.Add(Me.columnLote)
             Me.columnUds = New Global.System.Data.DataColumn("Uds", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnUds)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha, Me.columnAlmacen, Me.columnArticulo, Me.columnLote}, true))
         End Sub
 
         Public Function NewVentas_Movimientos_Stock_LotesRow() As Ventas_Movimientos_Stock_LotesRow
@@ -2192,6 +2233,507 @@ Partial Public Class DsResumenVentas
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class ResumenVentas_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ResumenVentas_CabeceraRow)
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnTerminal As Global.System.Data.DataColumn
+
+        Private columnActualizado_Todo As Global.System.Data.DataColumn
+
+        Private columnFecha_Ultima_Actualizacion As Global.System.Data.DataColumn
+
+        Private columnFecha_Ultima_Desactualizacion As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "ResumenVentas_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property TerminalColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTerminal
+            End Get
+        End Property
+
+        Public ReadOnly Property Actualizado_TodoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnActualizado_Todo
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_Ultima_ActualizacionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Ultima_Actualizacion
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_Ultima_DesactualizacionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Ultima_Desactualizacion
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ResumenVentas_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),ResumenVentas_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event ResumenVentas_CabeceraRowChanging As ResumenVentas_CabeceraRowChangeEventHandler
+
+        Public Event ResumenVentas_CabeceraRowChanged As ResumenVentas_CabeceraRowChangeEventHandler
+
+        Public Event ResumenVentas_CabeceraRowDeleting As ResumenVentas_CabeceraRowChangeEventHandler
+
+        Public Event ResumenVentas_CabeceraRowDeleted As ResumenVentas_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddResumenVentas_CabeceraRow(ByVal row As ResumenVentas_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddResumenVentas_CabeceraRow(ByVal Fecha As Date, ByVal Terminal As Decimal, ByVal Actualizado_Todo As Boolean, ByVal Fecha_Ultima_Actualizacion As Date, ByVal Fecha_Ultima_Desactualizacion As Date) As ResumenVentas_CabeceraRow
+            Dim rowResumenVentas_CabeceraRow As ResumenVentas_CabeceraRow = CType(Me.NewRow,ResumenVentas_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha, Terminal, Actualizado_Todo, Fecha_Ultima_Actualizacion, Fecha_Ultima_Desactualizacion}
+            rowResumenVentas_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowResumenVentas_CabeceraRow)
+            Return rowResumenVentas_CabeceraRow
+        End Function
+
+        Public Function FindByFechaTerminal(ByVal Fecha As Date, ByVal Terminal As Decimal) As ResumenVentas_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Fecha, Terminal}),ResumenVentas_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ResumenVentas_CabeceraDataTable = CType(MyBase.Clone,ResumenVentas_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ResumenVentas_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnTerminal = MyBase.Columns("Terminal")
+            Me.columnActualizado_Todo = MyBase.Columns("Actualizado_Todo")
+            Me.columnFecha_Ultima_Actualizacion = MyBase.Columns("Fecha_Ultima_Actualizacion")
+            Me.columnFecha_Ultima_Desactualizacion = MyBase.Columns("Fecha_Ultima_Desactualizacion")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnTerminal = New Global.System.Data.DataColumn("Terminal", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTerminal)
+            Me.columnActualizado_Todo = New Global.System.Data.DataColumn("Actualizado_Todo", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnActualizado_Todo)
+            Me.columnFecha_Ultima_Actualizacion = New Global.System.Data.DataColumn("Fecha_Ultima_Actualizacion", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Ultima_Actualizacion)
+            Me.columnFecha_Ultima_Desactualizacion = New Global.System.Data.DataColumn("Fecha_Ultima_Desactualizacion", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Ultima_Desactualizacion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha, Me.columnTerminal}, true))
+            Me.columnFecha.AllowDBNull = false
+            Me.columnTerminal.AllowDBNull = false
+        End Sub
+
+        Public Function NewResumenVentas_CabeceraRow() As ResumenVentas_CabeceraRow
+            Return CType(Me.NewRow,ResumenVentas_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ResumenVentas_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ResumenVentas_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent ResumenVentas_CabeceraRowChanged(Me, New ResumenVentas_CabeceraRowChangeEvent(CType(e.Row,ResumenVentas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent ResumenVentas_CabeceraRowChanging(Me, New ResumenVentas_CabeceraRowChangeEvent(CType(e.Row,ResumenVentas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent ResumenVentas_CabeceraRowDeleted(Me, New ResumenVentas_CabeceraRowChangeEvent(CType(e.Row,ResumenVentas_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent ResumenVentas_CabeceraRowDeleting(Me, New ResumenVentas_CabeceraRowChangeEvent(CType(e.Row,ResumenVentas_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveResumenVentas_CabeceraRow(ByVal row As ResumenVentas_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class ResumenVentas_CabeceraRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableResumenVentas_Cabecera As ResumenVentas_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableResumenVentas_Cabecera = CType(Me.Table,ResumenVentas_CabeceraDataTable)
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableResumenVentas_Cabecera.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'ResumenVentas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableResumenVentas_Cabecera.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Property Terminal() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableResumenVentas_Cabecera.TerminalColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal' in table 'ResumenVentas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableResumenVentas_Cabecera.TerminalColumn) = value
+            End Set
+        End Property
+
+        Public Property Actualizado_Todo() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableResumenVentas_Cabecera.Actualizado_TodoColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Actualizado_Todo' in table 'ResumenVentas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableResumenVentas_Cabecera.Actualizado_TodoColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha_Ultima_Actualizacion() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableResumenVentas_Cabecera.Fecha_Ultima_ActualizacionColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Ultima_Actualizacion' in table 'ResumenVentas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableResumenVentas_Cabecera.Fecha_Ultima_ActualizacionColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha_Ultima_Desactualizacion() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableResumenVentas_Cabecera.Fecha_Ultima_DesactualizacionColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Ultima_Desactualizacion' in table 'ResumenVentas_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableResumenVentas_Cabecera.Fecha_Ultima_DesactualizacionColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class ResumenVentas_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As ResumenVentas_CabeceraRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As ResumenVentas_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As ResumenVentas_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class Ventas_Movimientos_StockDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Ventas_Movimientos_StockRow)
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Private columnAlmacen As Global.System.Data.DataColumn
+
+        Private columnArticulo As Global.System.Data.DataColumn
+
+        Private columnUds As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Ventas_Movimientos_Stock"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        Public ReadOnly Property AlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmacen
+            End Get
+        End Property
+
+        Public ReadOnly Property ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnArticulo
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUds
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Ventas_Movimientos_StockRow
+            Get
+                Return CType(Me.Rows(index),Ventas_Movimientos_StockRow)
+            End Get
+        End Property
+
+        Public Event Ventas_Movimientos_StockRowChanging As Ventas_Movimientos_StockRowChangeEventHandler
+
+        Public Event Ventas_Movimientos_StockRowChanged As Ventas_Movimientos_StockRowChangeEventHandler
+
+        Public Event Ventas_Movimientos_StockRowDeleting As Ventas_Movimientos_StockRowChangeEventHandler
+
+        Public Event Ventas_Movimientos_StockRowDeleted As Ventas_Movimientos_StockRowChangeEventHandler
+
+        Public Overloads Sub AddVentas_Movimientos_StockRow(ByVal row As Ventas_Movimientos_StockRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddVentas_Movimientos_StockRow(ByVal Fecha As Date, ByVal Almacen As Decimal, ByVal Articulo As Decimal, ByVal Uds As Decimal) As Ventas_Movimientos_StockRow
+            Dim rowVentas_Movimientos_StockRow As Ventas_Movimientos_StockRow = CType(Me.NewRow,Ventas_Movimientos_StockRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha, Almacen, Articulo, Uds}
+            rowVentas_Movimientos_StockRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowVentas_Movimientos_StockRow)
+            Return rowVentas_Movimientos_StockRow
+        End Function
+
+        Public Function FindByFechaAlmacenArticulo(ByVal Fecha As Date, ByVal Almacen As Decimal, ByVal Articulo As Decimal) As Ventas_Movimientos_StockRow
+            Return CType(Me.Rows.Find(New Object() {Fecha, Almacen, Articulo}),Ventas_Movimientos_StockRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Ventas_Movimientos_StockDataTable = CType(MyBase.Clone,Ventas_Movimientos_StockDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Ventas_Movimientos_StockDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+            Me.columnAlmacen = MyBase.Columns("Almacen")
+            Me.columnArticulo = MyBase.Columns("Articulo")
+            Me.columnUds = MyBase.Columns("Uds")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.columnAlmacen = New Global.System.Data.DataColumn("Almacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmacen)
+            Me.columnArticulo = New Global.System.Data.DataColumn("Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnArticulo)
+            Me.columnUds = New Global.System.Data.DataColumn("Uds", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUds)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha, Me.columnAlmacen, Me.columnArticulo}, true))
+            Me.columnFecha.AllowDBNull = false
+            Me.columnAlmacen.AllowDBNull = false
+            Me.columnArticulo.AllowDBNull = false
+        End Sub
+
+        Public Function NewVentas_Movimientos_StockRow() As Ventas_Movimientos_StockRow
+            Return CType(Me.NewRow,Ventas_Movimientos_StockRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Ventas_Movimientos_StockRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Ventas_Movimientos_StockRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Ventas_Movimientos_StockRowChanged(Me, New Ventas_Movimientos_StockRowChangeEvent(CType(e.Row,Ventas_Movimientos_StockRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Ventas_Movimientos_StockRowChanging(Me, New Ventas_Movimientos_StockRowChangeEvent(CType(e.Row,Ventas_Movimientos_StockRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Ventas_Movimientos_StockRowDeleted(Me, New Ventas_Movimientos_StockRowChangeEvent(CType(e.Row,Ventas_Movimientos_StockRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Ventas_Movimientos_StockRowDeleting(Me, New Ventas_Movimientos_StockRowChangeEvent(CType(e.Row,Ventas_Movimientos_StockRow), e.Action))
+        End Sub
+
+        Public Sub RemoveVentas_Movimientos_StockRow(ByVal row As Ventas_Movimientos_StockRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Ventas_Movimientos_StockRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableVentas_Movimientos_Stock As Ventas_Movimientos_StockDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableVentas_Movimientos_Stock = CType(Me.Table,Ventas_Movimientos_StockDataTable)
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableVentas_Movimientos_Stock.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'Ventas_Movimientos_Stock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVentas_Movimientos_Stock.FechaColumn) = value
+            End Set
+        End Property
+
+        Public Property Almacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVentas_Movimientos_Stock.AlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen' in table 'Ventas_Movimientos_Stock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVentas_Movimientos_Stock.AlmacenColumn) = value
+            End Set
+        End Property
+
+        Public Property Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVentas_Movimientos_Stock.ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Articulo' in table 'Ventas_Movimientos_Stock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVentas_Movimientos_Stock.ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Uds() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableVentas_Movimientos_Stock.UdsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds' in table 'Ventas_Movimientos_Stock' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableVentas_Movimientos_Stock.UdsColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class Ventas_Movimientos_StockRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Ventas_Movimientos_StockRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Ventas_Movimientos_StockRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Ventas_Movimientos_StockRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

@@ -9,6 +9,8 @@ Partial Public Class DsStockInicial
     Private tableStockInicial_Lineas As StockInicial_LineasDataTable
     Private tableStockInicial_Sublineas_TyC As StockInicial_Sublineas_TyCDataTable
 
+    Private tableStockInicial_Cabecera As StockInicial_CabeceraDataTable
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -29,6 +31,13 @@ Partial Public Class DsStockInicial
     Public ReadOnly Property StockInicial_Sublineas_TyC() As StockInicial_Sublineas_TyCDataTable
         Get
             Return Me.tableStockInicial_Sublineas_TyC
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property StockInicial_Cabecera() As StockInicial_CabeceraDataTable
+        Get
+            Return Me.tableStockInicial_Cabecera
         End Get
     End Property
 
@@ -56,6 +65,12 @@ Partial Public Class DsStockInicial
                 Me.tableStockInicial_Sublineas_TyC.InitVars
             End If
         End If
+        Me.tableStockInicial_Cabecera = CType(MyBase.Tables("StockInicial_Cabecera"),StockInicial_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableStockInicial_Cabecera) Is Nothing) Then
+                Me.tableStockInicial_Cabecera.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -68,11 +83,15 @@ Partial Public Class DsStockInicial
         MyBase.Tables.Add(Me.tableStockInicial_Lineas)
         Me.tableStockInicial_Sublineas_TyC = New StockInicial_Sublineas_TyCDataTable()
         MyBase.Tables.Add(Me.tableStockInicial_Sublineas_TyC)
+        Me.tableStockInicial_Cabecera = New StockInicial_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableStockInicial_Cabecera)
     End Sub
 
     Public Delegate Sub StockInicial_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As StockInicial_LineasRowChangeEvent)
 
     Public Delegate Sub StockInicial_Sublineas_TyCRowChangeEventHandler(ByVal sender As Object, ByVal e As StockInicial_Sublineas_TyCRowChangeEvent)
+
+    Public Delegate Sub StockInicial_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As StockInicial_CabeceraRowChangeEvent)
 
     Partial Public Class StockInicial_LineasDataTable
         Inherits Global.System.Data.TypedTableBase(Of StockInicial_LineasRow)
@@ -941,6 +960,171 @@ Partial Public Class DsStockInicial
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class StockInicial_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of StockInicial_CabeceraRow)
+
+        Private columnAlmacen As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "StockInicial_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property AlmacenColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnAlmacen
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As StockInicial_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),StockInicial_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event StockInicial_CabeceraRowChanging As StockInicial_CabeceraRowChangeEventHandler
+
+        Public Event StockInicial_CabeceraRowChanged As StockInicial_CabeceraRowChangeEventHandler
+
+        Public Event StockInicial_CabeceraRowDeleting As StockInicial_CabeceraRowChangeEventHandler
+
+        Public Event StockInicial_CabeceraRowDeleted As StockInicial_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddStockInicial_CabeceraRow(ByVal row As StockInicial_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddStockInicial_CabeceraRow(ByVal Almacen As Decimal) As StockInicial_CabeceraRow
+            Dim rowStockInicial_CabeceraRow As StockInicial_CabeceraRow = CType(Me.NewRow,StockInicial_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Almacen}
+            rowStockInicial_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowStockInicial_CabeceraRow)
+            Return rowStockInicial_CabeceraRow
+        End Function
+
+        Public Function FindByAlmacen(ByVal Almacen As Decimal) As StockInicial_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Almacen}),StockInicial_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As StockInicial_CabeceraDataTable = CType(MyBase.Clone,StockInicial_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New StockInicial_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnAlmacen = MyBase.Columns("Almacen")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnAlmacen = New Global.System.Data.DataColumn("Almacen", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAlmacen)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnAlmacen}, true))
+            Me.columnAlmacen.AllowDBNull = false
+        End Sub
+
+        Public Function NewStockInicial_CabeceraRow() As StockInicial_CabeceraRow
+            Return CType(Me.NewRow,StockInicial_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New StockInicial_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(StockInicial_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent StockInicial_CabeceraRowChanged(Me, New StockInicial_CabeceraRowChangeEvent(CType(e.Row,StockInicial_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent StockInicial_CabeceraRowChanging(Me, New StockInicial_CabeceraRowChangeEvent(CType(e.Row,StockInicial_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent StockInicial_CabeceraRowDeleted(Me, New StockInicial_CabeceraRowChangeEvent(CType(e.Row,StockInicial_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent StockInicial_CabeceraRowDeleting(Me, New StockInicial_CabeceraRowChangeEvent(CType(e.Row,StockInicial_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveStockInicial_CabeceraRow(ByVal row As StockInicial_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class StockInicial_CabeceraRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableStockInicial_Cabecera As StockInicial_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableStockInicial_Cabecera = CType(Me.Table,StockInicial_CabeceraDataTable)
+        End Sub
+
+        Public Property Almacen() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableStockInicial_Cabecera.AlmacenColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Almacen' in table 'StockInicial_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableStockInicial_Cabecera.AlmacenColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class StockInicial_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As StockInicial_CabeceraRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As StockInicial_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As StockInicial_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

@@ -10,6 +10,8 @@ Partial Public Class DsTraspasoAlmacenes
     Private tableTraspasoAlmacenes_Sublineas As TraspasoAlmacenes_SublineasDataTable
     Private tableTraspasoAlmacenes_Sublineas_TyC As TraspasoAlmacenes_Sublineas_TyCDataTable
 
+    Private tableTraspasoAlmacenes_Cabecera As TraspasoAlmacenes_CabeceraDataTable
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -38,6 +40,13 @@ Partial Public Class DsTraspasoAlmacenes
     Public ReadOnly Property TraspasoAlmacenes_Sublineas_TyC() As TraspasoAlmacenes_Sublineas_TyCDataTable
         Get
             Return Me.tableTraspasoAlmacenes_Sublineas_TyC
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property TraspasoAlmacenes_Cabecera() As TraspasoAlmacenes_CabeceraDataTable
+        Get
+            Return Me.tableTraspasoAlmacenes_Cabecera
         End Get
     End Property
 
@@ -71,6 +80,12 @@ Partial Public Class DsTraspasoAlmacenes
                 Me.tableTraspasoAlmacenes_Sublineas_TyC.InitVars
             End If
         End If
+        Me.tableTraspasoAlmacenes_Cabecera = CType(MyBase.Tables("TraspasoAlmacenes_Cabecera"),TraspasoAlmacenes_CabeceraDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableTraspasoAlmacenes_Cabecera) Is Nothing) Then
+                Me.tableTraspasoAlmacenes_Cabecera.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -85,6 +100,8 @@ Partial Public Class DsTraspasoAlmacenes
         MyBase.Tables.Add(Me.tableTraspasoAlmacenes_Sublineas)
         Me.tableTraspasoAlmacenes_Sublineas_TyC = New TraspasoAlmacenes_Sublineas_TyCDataTable()
         MyBase.Tables.Add(Me.tableTraspasoAlmacenes_Sublineas_TyC)
+        Me.tableTraspasoAlmacenes_Cabecera = New TraspasoAlmacenes_CabeceraDataTable()
+        MyBase.Tables.Add(Me.tableTraspasoAlmacenes_Cabecera)
     End Sub
 
     Public Delegate Sub TraspasoAlmacenes_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As TraspasoAlmacenes_LineasRowChangeEvent)
@@ -92,6 +109,8 @@ Partial Public Class DsTraspasoAlmacenes
     Public Delegate Sub TraspasoAlmacenes_SublineasRowChangeEventHandler(ByVal sender As Object, ByVal e As TraspasoAlmacenes_SublineasRowChangeEvent)
 
     Public Delegate Sub TraspasoAlmacenes_Sublineas_TyCRowChangeEventHandler(ByVal sender As Object, ByVal e As TraspasoAlmacenes_Sublineas_TyCRowChangeEvent)
+
+    Public Delegate Sub TraspasoAlmacenes_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As TraspasoAlmacenes_CabeceraRowChangeEvent)
 
     Partial Public Class TraspasoAlmacenes_LineasDataTable
         Inherits Global.System.Data.TypedTableBase(Of TraspasoAlmacenes_LineasRow)
@@ -1941,6 +1960,171 @@ Partial Public Class DsTraspasoAlmacenes
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class TraspasoAlmacenes_CabeceraDataTable
+        Inherits Global.System.Data.TypedTableBase(Of TraspasoAlmacenes_CabeceraRow)
+
+        Private columnFecha As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "TraspasoAlmacenes_Cabecera"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property FechaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As TraspasoAlmacenes_CabeceraRow
+            Get
+                Return CType(Me.Rows(index),TraspasoAlmacenes_CabeceraRow)
+            End Get
+        End Property
+
+        Public Event TraspasoAlmacenes_CabeceraRowChanging As TraspasoAlmacenes_CabeceraRowChangeEventHandler
+
+        Public Event TraspasoAlmacenes_CabeceraRowChanged As TraspasoAlmacenes_CabeceraRowChangeEventHandler
+
+        Public Event TraspasoAlmacenes_CabeceraRowDeleting As TraspasoAlmacenes_CabeceraRowChangeEventHandler
+
+        Public Event TraspasoAlmacenes_CabeceraRowDeleted As TraspasoAlmacenes_CabeceraRowChangeEventHandler
+
+        Public Overloads Sub AddTraspasoAlmacenes_CabeceraRow(ByVal row As TraspasoAlmacenes_CabeceraRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddTraspasoAlmacenes_CabeceraRow(ByVal Fecha As Date) As TraspasoAlmacenes_CabeceraRow
+            Dim rowTraspasoAlmacenes_CabeceraRow As TraspasoAlmacenes_CabeceraRow = CType(Me.NewRow,TraspasoAlmacenes_CabeceraRow)
+            Dim columnValuesArray() As Object = New Object() {Fecha}
+            rowTraspasoAlmacenes_CabeceraRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowTraspasoAlmacenes_CabeceraRow)
+            Return rowTraspasoAlmacenes_CabeceraRow
+        End Function
+
+        Public Function FindByFecha(ByVal Fecha As Date) As TraspasoAlmacenes_CabeceraRow
+            Return CType(Me.Rows.Find(New Object() {Fecha}),TraspasoAlmacenes_CabeceraRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As TraspasoAlmacenes_CabeceraDataTable = CType(MyBase.Clone,TraspasoAlmacenes_CabeceraDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New TraspasoAlmacenes_CabeceraDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnFecha = MyBase.Columns("Fecha")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnFecha = New Global.System.Data.DataColumn("Fecha", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnFecha}, true))
+            Me.columnFecha.AllowDBNull = false
+        End Sub
+
+        Public Function NewTraspasoAlmacenes_CabeceraRow() As TraspasoAlmacenes_CabeceraRow
+            Return CType(Me.NewRow,TraspasoAlmacenes_CabeceraRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New TraspasoAlmacenes_CabeceraRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(TraspasoAlmacenes_CabeceraRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent TraspasoAlmacenes_CabeceraRowChanged(Me, New TraspasoAlmacenes_CabeceraRowChangeEvent(CType(e.Row,TraspasoAlmacenes_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent TraspasoAlmacenes_CabeceraRowChanging(Me, New TraspasoAlmacenes_CabeceraRowChangeEvent(CType(e.Row,TraspasoAlmacenes_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent TraspasoAlmacenes_CabeceraRowDeleted(Me, New TraspasoAlmacenes_CabeceraRowChangeEvent(CType(e.Row,TraspasoAlmacenes_CabeceraRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent TraspasoAlmacenes_CabeceraRowDeleting(Me, New TraspasoAlmacenes_CabeceraRowChangeEvent(CType(e.Row,TraspasoAlmacenes_CabeceraRow), e.Action))
+        End Sub
+
+        Public Sub RemoveTraspasoAlmacenes_CabeceraRow(ByVal row As TraspasoAlmacenes_CabeceraRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class TraspasoAlmacenes_CabeceraRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableTraspasoAlmacenes_Cabecera As TraspasoAlmacenes_CabeceraDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableTraspasoAlmacenes_Cabecera = CType(Me.Table,TraspasoAlmacenes_CabeceraDataTable)
+        End Sub
+
+        Public Property Fecha() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableTraspasoAlmacenes_Cabecera.FechaColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha' in table 'TraspasoAlmacenes_Cabecera' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableTraspasoAlmacenes_Cabecera.FechaColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class TraspasoAlmacenes_CabeceraRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As TraspasoAlmacenes_CabeceraRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As TraspasoAlmacenes_CabeceraRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As TraspasoAlmacenes_CabeceraRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction

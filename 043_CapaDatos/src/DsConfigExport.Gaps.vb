@@ -10,6 +10,8 @@ Partial Public Class DsConfigExport
 
     Private tableConfig_Export As Config_ExportDataTable
 
+    Private tableDtArticulosDesglosados As DtArticulosDesglosadosDataTable
+
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
 
     Public Sub New()
@@ -56,6 +58,13 @@ Partial Public Class DsConfigExport
         Me.EndInit
     End Sub
 
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property DtArticulosDesglosados() As DtArticulosDesglosadosDataTable
+        Get
+            Return Me.tableDtArticulosDesglosados
+        End Get
+    End Property
+
     Public Overrides Function Clone() As Global.System.Data.DataSet
         Dim cln As DsConfigExport = CType(MyBase.Clone,DsConfigExport)
         cln.InitVars
@@ -74,6 +83,12 @@ Partial Public Class DsConfigExport
                 Me.tableConfig_Export.InitVars
             End If
         End If
+        Me.tableDtArticulosDesglosados = CType(MyBase.Tables("DtArticulosDesglosados"),DtArticulosDesglosadosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableDtArticulosDesglosados) Is Nothing) Then
+                Me.tableDtArticulosDesglosados.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -84,6 +99,8 @@ Partial Public Class DsConfigExport
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableConfig_Export = New Config_ExportDataTable()
         MyBase.Tables.Add(Me.tableConfig_Export)
+        Me.tableDtArticulosDesglosados = New DtArticulosDesglosadosDataTable()
+        MyBase.Tables.Add(Me.tableDtArticulosDesglosados)
     End Sub
 
     Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
@@ -93,6 +110,8 @@ Partial Public Class DsConfigExport
     End Sub
 
     Public Delegate Sub Config_ExportRowChangeEventHandler(ByVal sender As Object, ByVal e As Config_ExportRowChangeEvent)
+
+    Public Delegate Sub DtArticulosDesglosadosRowChangeEventHandler(ByVal sender As Object, ByVal e As DtArticulosDesglosadosRowChangeEvent)
 
     Partial Public Class Config_ExportDataTable
         Inherits Global.System.Data.TypedTableBase(Of Config_ExportRow)
@@ -1057,4 +1076,213 @@ Partial Public Class DsConfigExport
             End Get
         End Property
     End Class
+
+    Partial Public Class DtArticulosDesglosadosDataTable
+        Inherits Global.System.Data.TypedTableBase(Of DtArticulosDesglosadosRow)
+
+        Private columnPLU As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnUds As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "DtArticulosDesglosados"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property PLUColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnPLU
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property UdsColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUds
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As DtArticulosDesglosadosRow
+            Get
+                Return CType(Me.Rows(index),DtArticulosDesglosadosRow)
+            End Get
+        End Property
+
+        Public Event DtArticulosDesglosadosRowChanging As DtArticulosDesglosadosRowChangeEventHandler
+
+        Public Event DtArticulosDesglosadosRowChanged As DtArticulosDesglosadosRowChangeEventHandler
+
+        Public Event DtArticulosDesglosadosRowDeleting As DtArticulosDesglosadosRowChangeEventHandler
+
+        Public Event DtArticulosDesglosadosRowDeleted As DtArticulosDesglosadosRowChangeEventHandler
+
+        Public Overloads Sub AddDtArticulosDesglosadosRow(ByVal row As DtArticulosDesglosadosRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddDtArticulosDesglosadosRow(ByVal PLU As Decimal, ByVal Descripcion As String, ByVal Uds As Decimal) As DtArticulosDesglosadosRow
+            Dim rowDtArticulosDesglosadosRow As DtArticulosDesglosadosRow = CType(Me.NewRow,DtArticulosDesglosadosRow)
+            Dim columnValuesArray() As Object = New Object() {PLU, Descripcion, Uds}
+            rowDtArticulosDesglosadosRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDtArticulosDesglosadosRow)
+            Return rowDtArticulosDesglosadosRow
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As DtArticulosDesglosadosDataTable = CType(MyBase.Clone,DtArticulosDesglosadosDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New DtArticulosDesglosadosDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnPLU = MyBase.Columns("PLU")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnUds = MyBase.Columns("Uds")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnPLU = New Global.System.Data.DataColumn("PLU", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPLU)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnUds = New Global.System.Data.DataColumn("Uds", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUds)
+            Me.columnPLU.AllowDBNull = false
+        End Sub
+
+        Public Function NewDtArticulosDesglosadosRow() As DtArticulosDesglosadosRow
+            Return CType(Me.NewRow,DtArticulosDesglosadosRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New DtArticulosDesglosadosRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(DtArticulosDesglosadosRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent DtArticulosDesglosadosRowChanged(Me, New DtArticulosDesglosadosRowChangeEvent(CType(e.Row,DtArticulosDesglosadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent DtArticulosDesglosadosRowChanging(Me, New DtArticulosDesglosadosRowChangeEvent(CType(e.Row,DtArticulosDesglosadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent DtArticulosDesglosadosRowDeleted(Me, New DtArticulosDesglosadosRowChangeEvent(CType(e.Row,DtArticulosDesglosadosRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent DtArticulosDesglosadosRowDeleting(Me, New DtArticulosDesglosadosRowChangeEvent(CType(e.Row,DtArticulosDesglosadosRow), e.Action))
+        End Sub
+
+        Public Sub RemoveDtArticulosDesglosadosRow(ByVal row As DtArticulosDesglosadosRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class DtArticulosDesglosadosRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableDtArticulosDesglosados As DtArticulosDesglosadosDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableDtArticulosDesglosados = CType(Me.Table,DtArticulosDesglosadosDataTable)
+        End Sub
+
+        Public Property PLU() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtArticulosDesglosados.PLUColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'PLU' in table 'DtArticulosDesglosados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtArticulosDesglosados.PLUColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtArticulosDesglosados.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'DtArticulosDesglosados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtArticulosDesglosados.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Uds() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtArticulosDesglosados.UdsColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds' in table 'DtArticulosDesglosados' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtArticulosDesglosados.UdsColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class DtArticulosDesglosadosRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As DtArticulosDesglosadosRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As DtArticulosDesglosadosRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As DtArticulosDesglosadosRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
 End Class
