@@ -12,4 +12,9 @@ Public Enum MovementKind As Integer
   Merma = 6
   Venta = 7
   Compra = 8
+  ''' <summary>
+  ''' Initial stock of a warehouse: replaces, adds to or clears its initial units (TipoSI 1, 2, 3).
+  ''' </summary>
+  CIERRE_CAJA = 9
+  FABRICACION = 10
 End Enum

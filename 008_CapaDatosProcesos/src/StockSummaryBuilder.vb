@@ -479,7 +479,7 @@ Partial Public Class StockSummaryBuilder
 
         ' Writes every collected stock, lot and TyC stock line as a sales movement dated
         ' fechaMovimiento.
-        PostStockMovements(dtStock, MovementKind.Ventas, fechaMovimiento, LotesStock, v_tbStockLineas_Tyc_TabTyc)
+        PostStockMovements(dtStock, MovementKind.Venta, fechaMovimiento, LotesStock, v_tbStockLineas_Tyc_TabTyc)
 
         ' TyC sale movements are saved only when the package feature is enabled. The TyC stock
         ' lines were already passed with the stock posting.

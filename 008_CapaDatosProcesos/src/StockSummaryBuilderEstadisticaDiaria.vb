@@ -104,7 +104,7 @@ Partial Public Class StockSummaryBuilder
                         Select Case Tipo_Proceso
 
                             ' TIPO 1 CUANDO EN EL PROCESO NO ME IMPORTA EL ALMACEN YA QUE EL PROCESO TIENE LUGAR EN UN SOLO PUNTO DE VENTA
-                            Case MovementKind.SI_COMPRA_O_DEVOLUCION
+                            Case MovementKind.Compra
                                 i = i + 1
                                 Estadistica_DiariaRow = Estadistica_Diaria.NewDTDesgloseRow
                                 '' columnas generales
@@ -130,7 +130,7 @@ Partial Public Class StockSummaryBuilder
                                 Estadistica_Diaria.AddDTDesgloseRow(Estadistica_DiariaRow)
 
                             '' TIPO 3 REGULARIZACIONES TAMBIEN PUEDEN SER TIPO 6 FABRICACION
-                            Case MovementKind.ENTRADA_SALIDA_Almacen
+                            Case MovementKind.Ajuste
 
                                 i = i + 1
                                 Estadistica_DiariaRow = Estadistica_Diaria.NewDTDesgloseRow
@@ -172,7 +172,7 @@ Partial Public Class StockSummaryBuilder
                             ' One transfer produces two stats rows: an exit from Almacen, then an
                             ' entry into Almacen2. Both carry the same Uds, so Numero advances
                             ' twice.
-                            Case MovementKind.SI_TRASPASO
+                            Case MovementKind.Traspaso
 
                                 i = i + 1
                                 Estadistica_DiariaRow = Estadistica_Diaria.NewDTDesgloseRow
@@ -203,7 +203,7 @@ Partial Public Class StockSummaryBuilder
                                 Estadistica_DiariaRow.ES = 1
                                 Estadistica_Diaria.AddDTDesgloseRow(Estadistica_DiariaRow)
 
-                            Case MovementKind.VENTAS_O_FABRICACION
+                            Case MovementKind.Salida
 
                                 Lin_Escandallo = Art.yez()
                                 Lin_EscandalloHijo = Art.yfo()
@@ -373,7 +373,7 @@ Partial Public Class StockSummaryBuilder
                                 End If
 
                             '*******************************VENTA********************************
-                            Case MovementKind.VENTAS
+                            Case MovementKind.Venta
                                 ' Sales of non-inventariable items produce no stats rows, so the
                                 ' stock loop below does nothing for them.
                                 If Art.yby.Es_Inventariable Then
@@ -463,7 +463,7 @@ Partial Public Class StockSummaryBuilder
                             End If
 
                             Select Case Tipo_Proceso
-                                Case MovementKind.SI_COMPRA_O_DEVOLUCION
+                                Case MovementKind.Compra
                                     ' Stock_Uds_Compras_Before holds the new Stock_Actual here and
                                     ' in every other case, not a value from before the update.
                                     Stock_Uds_Compras_After = Art_StockRow.Uds_Compras + Estadistica_DiariaRow.UdsTotales + Estadistica_DiariaRow.UdsRegalo
@@ -512,7 +512,7 @@ Partial Public Class StockSummaryBuilder
                                         Art_StockRow.Importe_Compras = Art_StockRow.Importe_Compras + Estadistica_DiariaRow.Total
                                         Art_StockRow.PMC = zDecimales.FPrecioAlmacen(Importe_PMC)
                                     End If
-                                Case MovementKind.ENTRADA_SALIDA_Almacen
+                                Case MovementKind.Ajuste
                                     If Estadistica_DiariaRow.ES = 1 Then
                                         Uds_ES_IN = Art_StockRow.Uds_Regularizacion_In + Estadistica_DiariaRow.UdsTotales
                                         Art_StockRow.Uds_Regularizacion_In = Uds_ES_IN
@@ -538,7 +538,7 @@ Partial Public Class StockSummaryBuilder
                                     'CUANDO ES FABRICACION
                                     Art_StockRow.Stock_Actual = Stock_Uds_Compras_Before
 
-                                Case MovementKind.SI_TRASPASO
+                                Case MovementKind.Traspaso
 
                                     If Estadistica_DiariaRow.ES = 1 Then 'Traspaso
 
@@ -569,7 +569,7 @@ Partial Public Class StockSummaryBuilder
                                     End If
                                     Art_StockRow.Stock_Actual = Stock_Uds_Compras_Before
 
-                                Case MovementKind.VENTAS_O_FABRICACION ' CUANDO SON VENTAS O FABRICACION
+                                Case MovementKind.Salida ' CUANDO SON VENTAS O FABRICACION
                                     ' sumar uds ventas
                                     Stock_Uds_Ventas_After = Art_StockRow.Uds_Ventas + Estadistica_DiariaRow.UdsTotales
                                     Stock_Uds_Compras_Before = Art_StockRow.Stock_Actual - Estadistica_DiariaRow.UdsTotales
@@ -579,7 +579,7 @@ Partial Public Class StockSummaryBuilder
                                     ' DtStock_AntesLotes to ajjn.
                                     ajjn(Estadistica_DiariaRow, DtStock_AntesLotes)
 
-                                Case MovementKind.VENTAS
+                                Case MovementKind.Venta
                                     ' sumar uds ventas
                                     Stock_Uds_Ventas_After = Art_StockRow.Uds_Ventas + Estadistica_DiariaRow.UdsTotales
                                     Stock_Uds_Compras_Before = Art_StockRow.Stock_Actual - Estadistica_DiariaRow.UdsTotales
