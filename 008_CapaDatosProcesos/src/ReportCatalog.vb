@@ -294,6 +294,127 @@ Partial Public Class ReportCatalog
         ''' builder, so two builds never share this value.
         ''' </summary>
         Private grouping As EnumAgrupacionInforme
+
+        Public Sub New(ByVal grouping As EnumAgrupacionInforme)
+            Me.grouping = grouping
+        End Sub
+
+        ''' <summary>
+        ''' A catalogue entry with its title, group and detail texts, the sub-entries it opens, the
+        ''' filters it asks for and the toggles and statuses it is offered under. A sub-entry has
+        ''' its option number as id and the report it belongs to as parent.
+        ''' </summary>
+        Private Function NewNode(ByVal id As Integer, ByVal parentId As Integer, ByVal title As String, ByVal group As String, ByVal detail As String, ByVal children As List(Of ItemNode),
+                                 ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus(), ByVal ParamArray filters As EnumFiltrosListados()) As ItemNode
+            Dim parameters As New List(Of WebLink_ComandosEncriptados_InOut.ParametroListado)
+            For Each filter As EnumFiltrosListados In filters
+                Dim valueType As Type = GetType(Decimal)
+                Select Case filter
+                    Case EnumFiltrosListados.Fecha, EnumFiltrosListados.Fechas, EnumFiltrosListados.Hora, EnumFiltrosListados.Horas
+                        valueType = GetType(Date)
+                    Case EnumFiltrosListados.TipoFechaEnDocumentos
+                        valueType = GetType(Integer)
+                End Select
+                parameters.Add(New WebLink_ComandosEncriptados_InOut.ParametroListado With {.CodigoParametro = filter, .NombreParametro = filter.ToString, .TipoValor = valueType})
+            Next
+            Return New ItemNode(id, parentId, title, detail, group, children, parameters, toggles, statuses)
+        End Function
+
+        ''' <summary>
+        ''' The filter that picks the terminals of the grouping: one or a range.
+        ''' </summary>
+        Private Function GroupingFilter(ByVal oneOnly As Boolean) As EnumFiltrosListados
+            Select Case grouping
+                Case EnumAgrupacionInforme.Local
+                    Return If(oneOnly, EnumFiltrosListados.Local, EnumFiltrosListados.Locales)
+                Case EnumAgrupacionInforme.GrupoTerminales
+                    Return If(oneOnly, EnumFiltrosListados.GrupoTerm, EnumFiltrosListados.GrupoTerms)
+                Case Else
+                    Return If(oneOnly, EnumFiltrosListados.Terminal, EnumFiltrosListados.Terminales)
+            End Select
+        End Function
+
+        ''' <summary>
+        ''' A report over a date range and the grouping's terminals.
+        ''' </summary>
+        Public Function CreateItem(ByVal id As Integer, ByVal title As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus(), Optional ByVal children As List(Of ItemNode) = Nothing, Optional ByVal parentId As Integer = 0) As ItemNode
+            Return NewNode(id, parentId, title, "", "", children, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False))
+        End Function
+
+        Public Function CreateItem(ByVal id As Integer, ByVal title As String, ByVal group As String, ByVal detail As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus(), Optional ByVal children As List(Of ItemNode) = Nothing, Optional ByVal parentId As Integer = 0) As ItemNode
+            Return NewNode(id, parentId, title, group, detail, children, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False))
+        End Function
+
+        ''' <summary>
+        ''' Option number option of report id.
+        ''' </summary>
+        Public Function CreateItem(ByVal id As Integer, ByVal title As String, ByVal [option] As Integer, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode([option], id, title, "", "", Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False))
+        End Function
+
+        ''' <summary>
+        ''' A report that also asks which document date it goes by.
+        ''' </summary>
+        Public Function CreateNewItem(ByVal id As Integer, ByVal title As String, ByVal [option] As Integer, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode([option], id, title, "", "", Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False), EnumFiltrosListados.TipoFechaEnDocumentos)
+        End Function
+
+        Public Function CreateNewItem(ByVal id As Integer, ByVal title As String, ByVal group As String, ByVal detail As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, group, detail, Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False), EnumFiltrosListados.TipoFechaEnDocumentos)
+        End Function
+
+        ''' <summary>
+        ''' A summary over dates, terminals and shifts.
+        ''' </summary>
+        Public Function CreateSummaryItem(ByVal id As Integer, ByVal title As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, "", "", Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False), EnumFiltrosListados.Turno)
+        End Function
+
+        ''' <summary>
+        ''' The cash drawer of one terminal on one day and shift.
+        ''' </summary>
+        Public Function CreateCashDrawerItem(ByVal id As Integer, ByVal title As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, "", "", Nothing, toggles, statuses, EnumFiltrosListados.Fecha, GroupingFilter(True), EnumFiltrosListados.Turno)
+        End Function
+
+        ''' <summary>
+        ''' A report grouped by department.
+        ''' </summary>
+        Public Function CreateGroupedItem(ByVal id As Integer, ByVal title As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, "", "", Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False), EnumFiltrosListados.Departamentos)
+        End Function
+
+        Public Function CreateGroupedItem(ByVal id As Integer, ByVal title As String, ByVal group As String, ByVal detail As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, group, detail, Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False), EnumFiltrosListados.Departamentos)
+        End Function
+
+        ''' <summary>
+        ''' A report detailed by article.
+        ''' </summary>
+        Public Function CreateDetailItem(ByVal id As Integer, ByVal title As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, "", "", Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False), EnumFiltrosListados.Articulos)
+        End Function
+
+        ''' <summary>
+        ''' The stock of a range of articles on a day.
+        ''' </summary>
+        Public Function CreateStockItem(ByVal id As Integer, ByVal title As String, ByVal group As String, ByVal detail As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, group, detail, Nothing, toggles, statuses, EnumFiltrosListados.Fecha, EnumFiltrosListados.Articulos)
+        End Function
+
+        ''' <summary>
+        ''' A report over dates, terminals and a range of hours.
+        ''' </summary>
+        Public Function CreateTimedItem(ByVal id As Integer, ByVal title As String, ByVal group As String, ByVal detail As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, group, detail, Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False), EnumFiltrosListados.Horas)
+        End Function
+
+        ''' <summary>
+        ''' A cash report over dates, terminals and shifts.
+        ''' </summary>
+        Public Function CreateCashItem(ByVal id As Integer, ByVal title As String, ByVal group As String, ByVal detail As String, ByVal toggles As FeatureToggle(), ByVal statuses As PaymentStatus()) As ItemNode
+            Return NewNode(id, 0, title, group, detail, Nothing, toggles, statuses, EnumFiltrosListados.Fechas, GroupingFilter(False), EnumFiltrosListados.Turno)
+        End Function
     End Class
 
 End Class

@@ -251,7 +251,7 @@ Partial Public Class StockSummaryBuilder
 			End With
 		Next
 
-		ajlh()
+		ReplaySalesMovements()
 
 		' Optional last step that reads and saves every article again, after all stock figures
 		' have been rebuilt.
@@ -535,6 +535,29 @@ Partial Public Class StockSummaryBuilder
 			End With
 		Next
 
-		ajli(ArticulosAfectados)
+		ReplaySalesMovements(ArticulosAfectados)
 	End Sub
+
+	''' <summary>
+	''' Books the stored daily sales movements (Ventas_Movimientos_Stock) to stock again, day by
+	''' day, after the counters were cleared: all of them, or only those of the given articles.
+	''' </summary>
+	Private Shared Sub ReplaySalesMovements(Optional ByVal articles As HashSet(Of Decimal) = Nothing)
+		Dim adapter As New CapaUtil.zTableAdapter
+		Dim movements As New CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_StockDataTable
+		adapter.Fill(movements, "*", "Ventas_Movimientos_Stock", "", "Fecha,Almacen,Articulo", True, True, "")
+		Dim stock As New CapaDatos_Stocks.DsStock.DTStockDataTable
+		Dim day As Date = Date.MinValue
+		For Each movement As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_StockRow In movements.Select("", "Fecha")
+			If articles IsNot Nothing AndAlso Not articles.Contains(movement.Articulo) Then Continue For
+			If movement.Fecha <> day AndAlso stock.Count > 0 Then
+				PostStockMovements(stock, MovementKind.Venta, day)
+				stock = New CapaDatos_Stocks.DsStock.DTStockDataTable
+			End If
+			day = movement.Fecha
+			stock.AddDTStockRow(movement.Fecha, movement.Articulo, movement.Almacen, 0, 0, 0, If(movement.IsNull("Uds"), 0D, movement.Uds), 0, 0, 0)
+		Next
+		If stock.Count > 0 Then PostStockMovements(stock, MovementKind.Venta, day)
+	End Sub
+
 End Class

@@ -426,7 +426,7 @@ Partial Public Class StockSummaryBuilder
                     ' becomes "123" before the lookup.
                     If IsNumericCode(codeText) Then codeText = codeText.TrimStart("0"c)
 
-                    articleCode = GetArticleCode(codeText, conversionValue, foundValue)
+                    articleCode = ResolveArticleCode(codeText, conversionValue, foundValue)
 
                     'si el valor( tipo num.articulo) es vacio
                     If articleCode = "" Then
@@ -550,7 +550,7 @@ Partial Public Class StockSummaryBuilder
                     codeText = codeText.Trim
                     If IsNumericCode(codeText) Then codeText = codeText.TrimStart("0"c)
 
-                    articleCode = GetArticleCode(codeText, conversionValue, foundValue)
+                    articleCode = ResolveArticleCode(codeText, conversionValue, foundValue)
 
                     If articleCode = "" Then
                         codeOk = False
@@ -673,7 +673,7 @@ Partial Public Class StockSummaryBuilder
 
                     If IsNumericCode(codeText) Then codeText = codeText.TrimStart("0"c)
 
-                    articleCode = GetArticleCode(codeText, conversionValue, foundValue)
+                    articleCode = ResolveArticleCode(codeText, conversionValue, foundValue)
 
                     If articleCode = "" Then
                         codeOk = False
@@ -821,5 +821,69 @@ Partial Public Class StockSummaryBuilder
         Next
         Return ""
     End Function
+
+    ''' <summary>
+    ''' The article code a read code stands for, as text: the code itself when it is an article,
+    ''' else the article of an alternative code (of that supplier, or of none), whose units per code
+    ''' go out in units. "" when no article has it.
+    ''' </summary>
+    Public Shared Function ResolveArticleCode(ByVal code As String, ByVal supplier As Decimal, ByRef units As Decimal) As String
+        Dim articleCode As Decimal
+        units = 1
+        If code.Trim = "" Then Return ""
+        If Decimal.TryParse(code, articleCode) AndAlso ArticuloMantenimiento.ArticleExists(articleCode) Then Return articleCode.ToString
+
+        Dim alternatives As New CapaDatos.DsArticulos.Articulos_AlternativosDataTable
+        Dim adapter As New CapaUtil.zTableAdapter
+        adapter.FillConParametros(alternatives, "*", "Articulos_Alternativos", "Codigo_Alternativo = @Codigo AND (Codigo_Proveedor = @Proveedor OR Codigo_Proveedor = 0 OR Codigo_Proveedor IS NULL)",
+                                  New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", code.Trim), New SqlClient.SqlParameter("@Proveedor", supplier)}, "Codigo_Proveedor DESC", True, True, "")
+        If alternatives.Count = 0 Then Return ""
+        If Not alternatives(0).IsNull("Unidades") AndAlso alternatives(0).Unidades <> 0 Then units = alternatives(0).Unidades
+        Return alternatives(0).Codigo.ToString
+    End Function
+
+    ''' <summary>
+    ''' The article a read code stands for, 0 when none: a size and colour code gives its article
+    ''' with isSizeColour set and its D1..D3; any other code is resolved as ResolveArticleCode does,
+    ''' with its units per code in units.
+    ''' </summary>
+    Public Shared Function FindArticleByLot(ByVal code As String, ByRef units As Decimal, ByRef isSizeColour As Boolean, ByRef d1 As Decimal, ByRef d2 As Decimal, ByRef d3 As Decimal, ByVal supplier As Decimal) As Decimal
+        units = 1
+        isSizeColour = False
+        d1 = 0
+        d2 = 0
+        d3 = 0
+        If code.Trim = "" Then Return 0
+
+        Dim sizeColour As New DataTable("Articulos_TyC")
+        Dim adapter As New CapaUtil.zTableAdapter
+        adapter.FillConParametros(sizeColour, "Articulo, D1, D2, D3", "Articulos_TyC", "CodigoAlternativo = @Codigo",
+                                  New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", code.Trim)}, "", True, True, "")
+        If sizeColour.Rows.Count > 0 Then
+            isSizeColour = True
+            d1 = CDec(sizeColour.Rows(0)("D1"))
+            d2 = CDec(sizeColour.Rows(0)("D2"))
+            d3 = CDec(sizeColour.Rows(0)("D3"))
+            Return CDec(sizeColour.Rows(0)("Articulo"))
+        End If
+
+        Dim articleCode As String = ResolveArticleCode(code, supplier, units)
+        If articleCode = "" Then Return 0
+        Return CDec(articleCode)
+    End Function
+
+    ''' <summary>
+    ''' Adds one imported value line (import type, article, value and the second value of type 4).
+    ''' </summary>
+    Private Shared Sub AddValueRow(ByVal valuesTable As DsStock.DTLisValDataTable, ByVal importType As Integer, ByVal articleCode As Decimal, ByVal amount As Decimal, ByVal extraAmount As Decimal)
+        valuesTable.AddDTLisValRow(importType, articleCode, amount, extraAmount)
+    End Sub
+
+    ''' <summary>
+    ''' Adds one imported cost line of an article, with its size and colour when it has one.
+    ''' </summary>
+    Private Shared Sub AddTyCCostRow(ByVal costTable As DsStock.DTASCIITyCDataTable, ByVal articleCode As Decimal, ByVal cost As Decimal, ByVal isSizeColour As Boolean, ByVal d1 As Decimal, ByVal d2 As Decimal, ByVal d3 As Decimal)
+        costTable.AddDTASCIITyCRow(articleCode, cost, isSizeColour, d1, d2, d3)
+    End Sub
 
 End Class

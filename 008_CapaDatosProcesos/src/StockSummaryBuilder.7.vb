@@ -162,7 +162,7 @@ Partial Public Class StockSummaryBuilder
                         codActual = codActual.TrimStart("0"c)
                     End If
 
-                    idArticulo = ajkc(codActual, datoAux, indicador, valor1, valor2, valor3, valorBase)
+                    idArticulo = FindArticleByLot(codActual, datoAux, indicador, valor1, valor2, valor3, valorBase)
 
                     ' A zero id means the code was not resolved. The line is reported and skipped,
                     ' and articuloValido is cleared so the zero-values check below does not also
@@ -200,7 +200,7 @@ Partial Public Class StockSummaryBuilder
                             WriteLogLine(obs2, sTitulo)
                         End If
                     Else
-                        ' A cost that parses is still rejected when ajmc returns any non-empty
+                        ' A cost that parses is still rejected when CheckNumberFormat returns any non-empty
                         ' text.
                         If CheckNumberFormat(valorCoste) <> "" Then
                             hayError = True
@@ -216,7 +216,7 @@ Partial Public Class StockSummaryBuilder
                     If cambiaCodigo = True And cambiaCoste = True And cambiaDtos = True And esValidoCoste = True And cambiaPrecio = True Then
                         ' A row is added only when every flag is still True. Rejected lines are
                         ' reported and skipped, and the loop carries on to the end of the file.
-                        ajmb(tabla, idArticulo, sCoste, indicador, valor1, valor2, valor3)
+                        AddTyCCostRow(tabla, idArticulo, sCoste, indicador, valor1, valor2, valor3)
                     End If
 
                 Next
@@ -265,7 +265,7 @@ Partial Public Class StockSummaryBuilder
                         codActual = codActual.TrimStart("0"c)
                     End If
 
-                    idArticulo = ajkc(codActual, datoAux, indicador, valor1, valor2, valor3, valorBase)
+                    idArticulo = FindArticleByLot(codActual, datoAux, indicador, valor1, valor2, valor3, valorBase)
 
                     If idArticulo = 0 Then
                         cambiaCodigo = False
@@ -313,7 +313,7 @@ Partial Public Class StockSummaryBuilder
 
                     'si todo es correcto volcamos la linea en la estructura de datos
                     If cambiaCodigo = True And cambiaCoste = True And cambiaDtos = True And esValidoCoste = True And cambiaPrecio = True Then
-                        ajmb(tabla, idArticulo, sCoste, indicador, valor1, valor2, valor3)
+                        AddTyCCostRow(tabla, idArticulo, sCoste, indicador, valor1, valor2, valor3)
                     End If
 
                 Next
@@ -361,7 +361,7 @@ Partial Public Class StockSummaryBuilder
                         codActual = codActual.TrimStart("0"c)
                     End If
 
-                    idArticulo = ajkc(codActual, datoAux, indicador, valor1, valor2, valor3, valorBase)
+                    idArticulo = FindArticleByLot(codActual, datoAux, indicador, valor1, valor2, valor3, valorBase)
 
                     If idArticulo = 0 Then
                         cambiaCodigo = False
@@ -408,7 +408,7 @@ Partial Public Class StockSummaryBuilder
 
                     'si todo es correcto volcamos el bloque en la estructura de datos
                     If cambiaCodigo = True And cambiaCoste = True And cambiaDtos = True And esValidoCoste = True And cambiaPrecio = True Then
-                        ajmb(tabla, idArticulo, sCoste, indicador, valor1, valor2, valor3)
+                        AddTyCCostRow(tabla, idArticulo, sCoste, indicador, valor1, valor2, valor3)
                     End If
 
                 Next

@@ -541,5 +541,168 @@ Partial Public Class StockSummaryBuilder
 
     End Sub
 
+    ''' <summary>
+    ''' Reads the article and its unit costs for the outgoing warehouse: PMC and UPC of the article
+    ''' (cost mode 1) or of its stock line in that warehouse (cost mode 2), or the manual cost when
+    ''' the article uses one in sales. The two factors come from the first line of its recipe over
+    ''' Uds_Escandalladas: a fixed part scales the units sold (unitFactor), a variable part scales
+    ''' the stock units and cost (purchaseFactor); both are 1 otherwise. False when the article
+    ''' cannot be read.
+    ''' </summary>
+    Private Shared Function ReadArticleCosts(ByVal article As ArticuloMantenimiento, ByVal costMode As Integer, ByVal articleCode As Decimal, ByVal warehouse As Decimal,
+                                             ByRef pmc As Decimal, ByRef upc As Decimal, ByRef purchaseFactor As Decimal, ByRef unitFactor As Decimal) As Boolean
+        pmc = 0
+        upc = 0
+        purchaseFactor = 1
+        unitFactor = 1
+
+        If Not article.Leer(articleCode) Then Return False
+
+        If article.Article.Activar_Coste_Manual_En_Ventas Then
+            pmc = article.Article.Coste_Manual
+            upc = article.Article.Coste_Manual
+        ElseIf costMode = 2 Then
+            Dim stockLines As New CapaDatos.DsArticulos.Articulos_StockDataTable
+            Dim adapter As New CapaUtil.zTableAdapter
+            adapter.FillConParametros(stockLines, "*", "Articulos_Stock", "Codigo = @Codigo AND Codigo_Almacen = @Almacen",
+                                      New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", articleCode), New SqlClient.SqlParameter("@Almacen", warehouse)}, "Linea", True, True, "")
+            If stockLines.Count > 0 Then
+                pmc = stockLines(0).PMC
+                upc = stockLines(0).UPC
+            End If
+        Else
+            pmc = article.Article.PMC
+            upc = article.Article.UPC
+        End If
+
+        If article.Lin(1).Rows.Count > 0 AndAlso article.Article.Uds_Escandalladas <> 0 Then
+            Dim recipeFactor As Decimal = CType(article.Lin(1).Rows(0), CapaDatos.DsArticulos.Articulos_EscandallosRow).Unidades / article.Article.Uds_Escandalladas
+            If article.TieneParteFija() Then unitFactor = recipeFactor
+            If article.TieneParteVariable() Then purchaseFactor = recipeFactor
+        End If
+
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Multiplies the two unit columns of a summary line or subline by the factor.
+    ''' </summary>
+    Private Shared Sub ApplyUnitFactor(ByVal row As DataRow, ByVal unitsColumn As String, ByVal pendingColumn As String, ByVal factor As Decimal)
+        row(unitsColumn) = CDec(row(unitsColumn)) * factor
+        row(pendingColumn) = CDec(row(pendingColumn)) * factor
+    End Sub
+
+    ''' <summary>
+    ''' Adds the stock movement of a costed subline: its pending units when posting (sign 1), all
+    ''' its units when undoing (sign -1), out of the subline's warehouse.
+    ''' </summary>
+    Private Shared Sub AddSublineMovement(ByVal stock As CapaDatos_Stocks.DsStock.DTStockDataTable, ByVal subline As CapaDatos_Stocks.DsResumenVentas.ResumenVentas_SublineasRow,
+                                          ByVal movementNumber As Integer, ByVal sign As Decimal, ByVal lots As CapaDatos_Stocks.DSTrazabilidad.StockLotes_LineasDataTable)
+        Dim units As Decimal = If(sign > 0, subline.Uds_Pendientes, subline.Uds)
+        stock.AddDTStockRow(subline.Fecha, subline.Cod_Articulo_Sublinea, subline.Almacen, 0, 0, 0, sign * units, subline.Precio, 0, sign * subline.Total)
+    End Sub
+
+    ''' <summary>
+    ''' Adds the stock movement of a costed line, like AddSublineMovement. A size and colour line
+    ''' also adds its stock change (negative when posting) to tycStock and its units to the day's
+    ''' TyC sales movements (one row per warehouse, article and D1..D3).
+    ''' </summary>
+    Private Shared Sub AddLineMovement(ByVal stock As CapaDatos_Stocks.DsStock.DTStockDataTable, ByVal line As CapaDatos_Stocks.DsResumenVentas.ResumenVentas_LineasRow,
+                                       ByVal movementNumber As Integer, ByVal sign As Decimal, ByVal lots As CapaDatos_Stocks.DSTrazabilidad.StockLotes_LineasDataTable,
+                                       ByVal tycStock As CapaDatos_Stocks.DsTyC.DTStockTyCDataTable, ByVal tycSales As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_Stock_TyCDataTable)
+        Dim units As Decimal = If(sign > 0, line.Uds_Pendientes, line.Uds)
+        stock.AddDTStockRow(line.Fecha, line.Cod_Articulo, line.Almacen, 0, 0, 0, sign * units, line.Precio, 0, sign * line.Total)
+
+        If line.TyC Then
+            tycStock.AddDTStockTyCRow(line.Cod_Articulo, line.Almacen, line.D1, line.D2, line.D3, -sign * units)
+            Dim sales As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_Stock_TyCRow = Nothing
+            For Each existing As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_Stock_TyCRow In tycSales.Select(String.Format("Almacen = {0} AND Articulo = {1} AND D1 = {2} AND D2 = {3} AND D3 = {4}", line.Almacen, line.Cod_Articulo, line.D1, line.D2, line.D3))
+                sales = existing
+            Next
+            If sales Is Nothing Then
+                tycSales.AddVentas_Movimientos_Stock_TyCRow(line.Fecha, line.Almacen, line.Cod_Articulo, line.D1, line.D2, line.D3, sign * units)
+            Else
+                sales.Uds += sign * units
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Adds the collected TyC sales movements to the stored ones of the same date, warehouse,
+    ''' article and D1..D3, creating those that do not exist yet.
+    ''' </summary>
+    Private Shared Sub SaveTyCMovements(ByVal movements As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_Stock_TyCDataTable)
+        Dim adapter As New CapaUtil.zTableAdapter
+        For Each movement As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_Stock_TyCRow In movements.Select
+            Dim stored As New CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_Stock_TyCDataTable
+            adapter.FillConParametros(stored, "*", "Ventas_Movimientos_Stock_TyC", "Fecha = @Fecha AND Almacen = @Almacen AND Articulo = @Articulo AND D1 = @D1 AND D2 = @D2 AND D3 = @D3",
+                                      New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Fecha", movement.Fecha), New SqlClient.SqlParameter("@Almacen", movement.Almacen),
+                                      New SqlClient.SqlParameter("@Articulo", movement.Articulo), New SqlClient.SqlParameter("@D1", movement.D1),
+                                      New SqlClient.SqlParameter("@D2", movement.D2), New SqlClient.SqlParameter("@D3", movement.D3)}, "", True, True, "")
+            If stored.Count = 0 Then
+                stored.AddVentas_Movimientos_Stock_TyCRow(movement.Fecha, movement.Almacen, movement.Articulo, movement.D1, movement.D2, movement.D3, movement.Uds)
+            Else
+                stored(0).Uds = If(stored(0).IsUdsNull, 0D, stored(0).Uds) + movement.Uds
+            End If
+            adapter.Update(stored)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The factor by which posting a sale of this article scales its units into stock units: the
+    ''' variable part of its recipe (first line's units over Uds_Escandalladas), 1 for any other
+    ''' article or one that cannot be read.
+    ''' </summary>
+    Public Shared Function GetUnitCost(ByVal articleCode As String) As Decimal
+        Dim article As New ArticuloMantenimiento(True, False, False, False, False, False, False, False, False, False, False)
+        Dim pmc, upc, purchaseFactor, unitFactor As Decimal
+        Dim code As Decimal
+        If Not Decimal.TryParse(articleCode, code) Then Return 1
+        If Not ReadArticleCosts(article, 1, code, 0, pmc, upc, purchaseFactor, unitFactor) Then Return 1
+        Return purchaseFactor
+    End Function
+
+    ''' <summary>
+    ''' The units a stored summary row was sold with: its posted part was scaled by the factor when
+    ''' posted, its pending part was not. For example, Uds 6 with 2 pending and factor 2 gives 4.
+    ''' </summary>
+    Public Shared Function SplitUnits(ByVal units As Decimal, ByVal pendingUnits As Decimal, ByVal factor As Decimal) As Decimal
+        If factor = 0 Then Return units
+        Return (units - pendingUnits) / factor + pendingUnits
+    End Function
+
+    ''' <summary>
+    ''' The stored units of a row sold with soldUnits of which pendingUnits are still to post: the
+    ''' inverse of SplitUnits.
+    ''' </summary>
+    Public Shared Function MergeUnits(ByVal soldUnits As Decimal, ByVal pendingUnits As Decimal, ByVal factor As Decimal) As Decimal
+        Return (soldUnits - pendingUnits) * factor + pendingUnits
+    End Function
+
+    ''' <summary>
+    ''' Posts (updateType 1) or undoes the sales summaries of terminals terminalFrom..terminalTo
+    ''' for each day from dateFrom to dateTo. Returns "" or the first error text.
+    ''' </summary>
+    Public Shared Function RecalculateStock2(ByVal dateFrom As Date, ByVal dateTo As Date, ByVal terminalFrom As Decimal, ByVal terminalTo As Decimal,
+                                             ByVal updateType As Integer, ByVal showCostErrors As Boolean) As String
+        Dim adapter As New CapaUtil.zTableAdapter
+        Dim day As Date = dateFrom.Date
+        Try
+            While day <= dateTo.Date
+                Dim summary As New CapaDatos_Stocks.DsResumenVentas
+                Dim filter As String = "Fecha = @Fecha AND Terminal >= @TerminalDesde AND Terminal <= @TerminalHasta"
+                For Each table As DataTable In New DataTable() {summary.ResumenVentas_Cabecera, summary.ResumenVentas_Lineas, summary.ResumenVentas_Sublineas, summary.ResumenVentas_Lotes}
+                    adapter.FillConParametros(table, "*", table.TableName, filter, New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Fecha", day),
+                                              New SqlClient.SqlParameter("@TerminalDesde", terminalFrom), New SqlClient.SqlParameter("@TerminalHasta", terminalTo)}, "", False, True, "")
+                Next
+                If adapter.ErrorDescripcion <> "" Then Return adapter.ErrorDescripcion
+                If summary.ResumenVentas_Lineas.Count > 0 Then ApplySalesSummary(summary, updateType, day, showCostErrors)
+                day = day.AddDays(1)
+            End While
+        Catch ex As Exception
+            Return ex.Message
+        End Try
+        Return ""
+    End Function
 
 End Class

@@ -548,10 +548,10 @@ Partial Public Class StockSummaryBuilder
 
                                         ' On the entry row UdsRegalo holds the source warehouse
                                         ' (set at 189), not units. That is why it is passed to
-                                        ' ajjk here.
-                                        PMC_Traspaso = ajjk(Estadistica_DiariaRow.CodArticulo, Estadistica_DiariaRow.UdsRegalo)
+                                        ' WarehouseAverageCost here.
+                                        PMC_Traspaso = WarehouseAverageCost(Estadistica_DiariaRow.CodArticulo, Estadistica_DiariaRow.UdsRegalo)
                                         ' The transfer amount is the units times the value from
-                                        ' ajjk. Example: 4 units × 2.5 = 10.
+                                        ' WarehouseAverageCost. Example: 4 units × 2.5 = 10.
                                         Art_StockRow.Importe_Traspasos = Art_StockRow.Importe_Traspasos + (Estadistica_DiariaRow.UdsTotales * PMC_Traspaso) 'acumulo el importe de precio medio por unidad al entrar un traspaso de unos valor
 
                                         ' Uds_Traspaso_In was raised at 476, so the new units are
@@ -576,8 +576,8 @@ Partial Public Class StockSummaryBuilder
                                     Art_StockRow.Uds_Ventas = Stock_Uds_Ventas_After
                                     Art_StockRow.Stock_Actual = Stock_Uds_Compras_Before
                                     ' Only this movement kind passes each booked row and
-                                    ' DtStock_AntesLotes to ajjn.
-                                    ajjn(Estadistica_DiariaRow, DtStock_AntesLotes)
+                                    ' DtStock_AntesLotes to TakeFromLots.
+                                    TakeFromLots(Estadistica_DiariaRow, DtStock_AntesLotes)
 
                                 Case MovementKind.Venta
                                     ' sumar uds ventas
@@ -694,17 +694,107 @@ Partial Public Class StockSummaryBuilder
 
             ''**********************************************************************************************
 
-            resultado_ = ajjl(DtStock_AntesLotes)
-            ' ajjl and ajjm run only after every stock row has been written, each returning its
+            resultado_ = SaveLotStock(DtStock_AntesLotes)
+            ' SaveLotStock and SaveTyCStock run only after every stock row has been written, each returning its
             ' error text.
             If resultado_ <> "" Then Return resultado_
-            resultado_ = ajjm(DtStockTyC_Antes)
+            resultado_ = SaveTyCStock(DtStockTyC_Antes)
             If resultado_ <> "" Then Return resultado_
             ' This is reached only when every step returned an empty text. Any early Return leaves
             ' the Using block without it.
             Transaction.Complete()
 
         End Using
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The average cost (PMC) of the article in a warehouse, 0 when it has no stock line there.
+    ''' </summary>
+    Private Shared Function WarehouseAverageCost(ByVal articleCode As Decimal, ByVal warehouse As Decimal) As Decimal
+        Dim stockLines As New Articulos_StockDataTable
+        Dim adapter As New CapaUtil.zTableAdapter
+        adapter.FillConParametros(stockLines, "*", "Articulos_Stock", "Codigo = @Codigo AND Codigo_Almacen = @Almacen",
+                                  New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", articleCode), New SqlClient.SqlParameter("@Almacen", warehouse)}, "Linea", True, True, "")
+        If stockLines.Count = 0 OrElse stockLines(0).IsNull("PMC") Then Return 0
+        Return stockLines(0).PMC
+    End Function
+
+    ''' <summary>
+    ''' Takes the units of a booked stock row out of the article's lots in that warehouse, oldest
+    ''' lot first, as negative rows of lots. Nothing is taken without traceability or a lot table,
+    ''' or from lots with no stock.
+    ''' </summary>
+    Private Shared Sub TakeFromLots(ByVal row As DTDesgloseRow, ByVal lots As StockLotes_LineasDataTable)
+        If lots Is Nothing OrElse Not AppState.GeneralParams.Activar_Trazabilidad Then Exit Sub
+        Dim stored As New StockLotes_LineasDataTable
+        Dim adapter As New CapaUtil.zTableAdapter
+        adapter.FillConParametros(stored, "*", "StockLotes_Lineas", "Articulo = @Articulo AND Almacen = @Almacen AND UdsStock > 0",
+                                  New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", row.CodArticulo), New SqlClient.SqlParameter("@Almacen", row.Almacen)}, "Lote", True, True, "")
+        Dim pending As Decimal = row.UdsTotales
+        For Each lot As StockLotes_LineasRow In stored.Select
+            If pending <= 0 Then Exit For
+            Dim taken As Decimal = Math.Min(pending, lot.UdsStock)
+            lots.AddStockLotes_LineasRow(lot.Articulo, lot.Lote, lot.Almacen, -taken)
+            pending -= taken
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Adds each lot stock change to the stored lot line of its article, lot and warehouse,
+    ''' creating it when missing. Returns "" or the error text.
+    ''' </summary>
+    Private Shared Function SaveLotStock(ByVal lots As StockLotes_LineasDataTable) As String
+        If lots Is Nothing Then Return ""
+        Dim adapter As New CapaUtil.zTableAdapter
+        For Each change As StockLotes_LineasRow In lots.Select
+            Dim stored As New StockLotes_LineasDataTable
+            adapter.FillConParametros(stored, "*", "StockLotes_Lineas", "Articulo = @Articulo AND Lote = @Lote AND Almacen = @Almacen",
+                                      New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", change.Articulo), New SqlClient.SqlParameter("@Lote", change.Lote),
+                                      New SqlClient.SqlParameter("@Almacen", change.Almacen)}, "", True, True, "")
+            If stored.Count = 0 Then
+                stored.AddStockLotes_LineasRow(change.Articulo, change.Lote, change.Almacen, change.UdsStock)
+            Else
+                stored(0).UdsStock = If(stored(0).IsNull("UdsStock"), 0D, stored(0).UdsStock) + change.UdsStock
+            End If
+            adapter.Update(stored)
+            If adapter.ErrorDescripcion <> "" Then Return adapter.ErrorDescripcion
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Adds each size and colour stock change to the article's TyC stock in that warehouse (SA),
+    ''' counting the units taken out as sold (UV), and creates the stock line when missing. Returns
+    ''' "" or the error text.
+    ''' </summary>
+    Private Shared Function SaveTyCStock(ByVal changes As CapaDatos_Stocks.DsTyC.DTStockTyCDataTable) As String
+        If changes Is Nothing Then Return ""
+        Dim adapter As New CapaUtil.zTableAdapter
+        For Each change As CapaDatos_Stocks.DsTyC.DTStockTyCRow In changes.Select
+            Dim stored As New DataTable("Articulos_TyC_Stock")
+            adapter.FillConParametros(stored, "*", "Articulos_TyC_Stock", "Articulo = @Articulo AND Almacen = @Almacen AND D1 = @D1 AND D2 = @D2 AND D3 = @D3",
+                                      New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", change.Articulo), New SqlClient.SqlParameter("@Almacen", change.Almacen),
+                                      New SqlClient.SqlParameter("@D1", change.D1), New SqlClient.SqlParameter("@D2", change.D2), New SqlClient.SqlParameter("@D3", change.D3)}, "", True, True, "")
+            Dim line As DataRow
+            If stored.Rows.Count = 0 Then
+                line = stored.NewRow
+                line("Articulo") = change.Articulo
+                line("Almacen") = change.Almacen
+                line("D1") = change.D1
+                line("D2") = change.D2
+                line("D3") = change.D3
+                line("SA") = 0D
+                line("UV") = 0D
+                stored.Rows.Add(line)
+            Else
+                line = stored.Rows(0)
+            End If
+            line("SA") = If(IsDBNull(line("SA")), 0D, CDec(line("SA"))) + change.Uds
+            line("UV") = If(IsDBNull(line("UV")), 0D, CDec(line("UV"))) - change.Uds
+            adapter.Update(stored)
+            If adapter.ErrorDescripcion <> "" Then Return adapter.ErrorDescripcion
+        Next
         Return ""
     End Function
 

@@ -89,6 +89,19 @@ Public Class ItemNode
     Private _featureToggles As IEnumerable(Of FeatureToggle)
     Private _paymentStatuses As IEnumerable(Of PaymentStatus)
 
+    Public Sub New(ByVal id As Integer, ByVal parentId As Integer, ByVal name As String, ByVal detail As String, ByVal key As String, ByVal children As List(Of ItemNode),
+                   ByVal parameters As List(Of LantaZa.WebLink_ComandosEncriptados_InOut.ParametroListado), ByVal featureToggles As IEnumerable(Of FeatureToggle), ByVal paymentStatuses As IEnumerable(Of PaymentStatus))
+        _id = id
+        _parentId = parentId
+        _name = name
+        _detail = detail
+        _key = key
+        _children = children
+        _parameters = parameters
+        _featureToggles = featureToggles
+        _paymentStatuses = paymentStatuses
+    End Sub
+
 End Class
 
 Namespace ClearOne.Configuracion

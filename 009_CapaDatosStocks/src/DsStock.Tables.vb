@@ -4412,6 +4412,14 @@ Partial Public Class DsStock
     Partial Public Class DTLisValDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTLisValRow)
 
+        Private columnTipo As Global.System.Data.DataColumn
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnValor As Global.System.Data.DataColumn
+
+        Private columnValor2 As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTLisVal"
@@ -4457,6 +4465,38 @@ Partial Public Class DsStock
 
         Public Event DTLisValRowDeleted As DTLisValRowChangeEventHandler
 
+        Public ReadOnly Property TipoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTipo
+            End Get
+        End Property
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property ValorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValor
+            End Get
+        End Property
+
+        Public ReadOnly Property Valor2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnValor2
+            End Get
+        End Property
+
+        Public Overloads Function AddDTLisValRow(ByVal Tipo As Integer, ByVal Codigo As Decimal, ByVal Valor As Decimal, ByVal Valor2 As Decimal) As DTLisValRow
+            Dim rowDTLisValRow As DTLisValRow = CType(Me.NewRow,DTLisValRow)
+            Dim columnValuesArray() As Object = New Object() {Tipo, Codigo, Valor, Valor2}
+            rowDTLisValRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTLisValRow)
+            Return rowDTLisValRow
+        End Function
+
         Public Overloads Sub AddDTLisValRow(ByVal row As DTLisValRow)
             Me.Rows.Add(row)
         End Sub
@@ -4472,9 +4512,21 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnTipo = MyBase.Columns("Tipo")
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnValor = MyBase.Columns("Valor")
+            Me.columnValor2 = MyBase.Columns("Valor2")
         End Sub
 
         Private Sub InitClass()
+            Me.columnTipo = New Global.System.Data.DataColumn("Tipo", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTipo)
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnValor = New Global.System.Data.DataColumn("Valor", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor)
+            Me.columnValor2 = New Global.System.Data.DataColumn("Valor2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnValor2)
         End Sub
 
         Public Function NewDTLisValRow() As DTLisValRow
@@ -4522,6 +4574,58 @@ Partial Public Class DsStock
             MyBase.New(rb)
             Me.tableDTLisVal = CType(Me.Table,DTLisValDataTable)
         End Sub
+        Public Property Tipo() As Integer
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTLisVal.TipoColumn),Integer)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Tipo' in table 'DTLisVal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTLisVal.TipoColumn) = value
+            End Set
+        End Property
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTLisVal.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'DTLisVal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTLisVal.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Valor() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTLisVal.ValorColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Valor' in table 'DTLisVal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTLisVal.ValorColumn) = value
+            End Set
+        End Property
+
+        Public Property Valor2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTLisVal.Valor2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Valor2' in table 'DTLisVal' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTLisVal.Valor2Column) = value
+            End Set
+        End Property
+
     End Class
 
     Public Class DTLisValRowChangeEvent
@@ -7175,6 +7279,18 @@ Partial Public Class DsStock
     Partial Public Class DTASCIITyCDataTable
         Inherits Global.System.Data.TypedTableBase(Of DTASCIITyCRow)
 
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnCoste As Global.System.Data.DataColumn
+
+        Private columnTyC As Global.System.Data.DataColumn
+
+        Private columnD1 As Global.System.Data.DataColumn
+
+        Private columnD2 As Global.System.Data.DataColumn
+
+        Private columnD3 As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DTASCIITyC"
@@ -7220,6 +7336,50 @@ Partial Public Class DsStock
 
         Public Event DTASCIITyCRowDeleted As DTASCIITyCRowChangeEventHandler
 
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property CosteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCoste
+            End Get
+        End Property
+
+        Public ReadOnly Property TyCColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTyC
+            End Get
+        End Property
+
+        Public ReadOnly Property D1Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD1
+            End Get
+        End Property
+
+        Public ReadOnly Property D2Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD2
+            End Get
+        End Property
+
+        Public ReadOnly Property D3Column() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnD3
+            End Get
+        End Property
+
+        Public Overloads Function AddDTASCIITyCRow(ByVal Codigo As Decimal, ByVal Coste As Decimal, ByVal TyC As Boolean, ByVal D1 As Decimal, ByVal D2 As Decimal, ByVal D3 As Decimal) As DTASCIITyCRow
+            Dim rowDTASCIITyCRow As DTASCIITyCRow = CType(Me.NewRow,DTASCIITyCRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Coste, TyC, D1, D2, D3}
+            rowDTASCIITyCRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDTASCIITyCRow)
+            Return rowDTASCIITyCRow
+        End Function
+
         Public Overloads Sub AddDTASCIITyCRow(ByVal row As DTASCIITyCRow)
             Me.Rows.Add(row)
         End Sub
@@ -7235,9 +7395,27 @@ Partial Public Class DsStock
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnCoste = MyBase.Columns("Coste")
+            Me.columnTyC = MyBase.Columns("TyC")
+            Me.columnD1 = MyBase.Columns("D1")
+            Me.columnD2 = MyBase.Columns("D2")
+            Me.columnD3 = MyBase.Columns("D3")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnCoste = New Global.System.Data.DataColumn("Coste", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCoste)
+            Me.columnTyC = New Global.System.Data.DataColumn("TyC", GetType(Boolean), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTyC)
+            Me.columnD1 = New Global.System.Data.DataColumn("D1", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD1)
+            Me.columnD2 = New Global.System.Data.DataColumn("D2", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD2)
+            Me.columnD3 = New Global.System.Data.DataColumn("D3", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnD3)
         End Sub
 
         Public Function NewDTASCIITyCRow() As DTASCIITyCRow
@@ -7285,6 +7463,84 @@ Partial Public Class DsStock
             MyBase.New(rb)
             Me.tableDTASCIITyC = CType(Me.Table,DTASCIITyCDataTable)
         End Sub
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTASCIITyC.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'DTASCIITyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTASCIITyC.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Coste() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTASCIITyC.CosteColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Coste' in table 'DTASCIITyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTASCIITyC.CosteColumn) = value
+            End Set
+        End Property
+
+        Public Property TyC() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTASCIITyC.TyCColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TyC' in table 'DTASCIITyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTASCIITyC.TyCColumn) = value
+            End Set
+        End Property
+
+        Public Property D1() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTASCIITyC.D1Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D1' in table 'DTASCIITyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTASCIITyC.D1Column) = value
+            End Set
+        End Property
+
+        Public Property D2() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTASCIITyC.D2Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D2' in table 'DTASCIITyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTASCIITyC.D2Column) = value
+            End Set
+        End Property
+
+        Public Property D3() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDTASCIITyC.D3Column),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'D3' in table 'DTASCIITyC' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDTASCIITyC.D3Column) = value
+            End Set
+        End Property
+
     End Class
 
     Public Class DTASCIITyCRowChangeEvent
