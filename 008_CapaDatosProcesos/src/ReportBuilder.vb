@@ -87,7 +87,7 @@ Partial Public Class ReportBuilder
                     Return Traducs.Traducs.Traduc(20332)
                 End If
 
-                If zgo(config(0)) = False Then Return ""
+                If ShouldSend(config(0)) = False Then Return ""
 
                 Dim importeCaja As String
                 Dim efectivoCajon As String
@@ -95,11 +95,11 @@ Partial Public Class ReportBuilder
                 ' VB's If operator evaluates only the chosen branch, so a section's query runs
                 ' only when its flag is on. The tables below and the complimentary and
                 ' cancellation calls run regardless of the flags.
-                importeCaja = If(config(0).ImporteTotalCaja, $"<p><b>{Traducs.Traducs.Traduc(20273)}: </b>{zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta):0.00}</p>", "")              ' Importe Caja
-                efectivoCajon = If(config(0).EfectivoCajonAutomatico, $"<p><b>Efectivo Cajón Automático: </b>{bkks(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T"):0.00}</p>", "")
+                importeCaja = If(config(0).ImporteTotalCaja, $"<p><b>{Traducs.Traducs.Traduc(20273)}: </b>{CashTotal(turnoInicial, turnoFinal, fechaDesde, fechaHasta):0.00}</p>", "")              ' Importe Caja
+                efectivoCajon = If(config(0).EfectivoCajonAutomatico, $"<p><b>Efectivo Cajón Automático: </b>{AutomaticDrawerCash(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T"):0.00}</p>", "")
 
                 ' Importe Caja por Formas de Pago
-                Dim formasPago As DataTable = zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T")
+                Dim formasPago As DataTable = CashByPaymentMethod(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T")
                 ' An empty result still yields one row spanning all three columns with a
                 ' translated text, so the table is never headerless and empty.
                 Dim filasFormasPago As String = If(formasPago.Select().Length = 0, $"<tr><td colspan='3'>{Traducs.Traducs.Traduc(20329)}</td></tr>", "")
@@ -114,29 +114,29 @@ Partial Public Class ReportBuilder
                 Dim importeFormasPago As String = If(config(0).ImporteTotalCaja, $"<p><b>Importe Caja por Formas de Pago: </b>{tablaFormasPago}</p>", "")
 
                 ' Producción
-                Dim produccionBarra As String = If(config(0).ProduccionBarra, $"<p><b>{Traducs.Traducs.Traduc(20276)}: </b>{zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T", SalesChannel.Bar):0.00}</p>", "")
-                Dim produccionMesa As String = If(config(0).ProduccionMesa, $"<p><b>{Traducs.Traducs.Traduc(20277)}: </b>{zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T", SalesChannel.Table):0.00}</p>", "")
-                Dim produccionAlbaranes As String = If(config(0).ProduccionAlbaranes, $"<p><b>{Traducs.Traducs.Traduc(20278)}: </b>{zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T", SalesChannel.Delivery):0.00}</p>", "")
-                Dim produccionTotal As String = If(config(0).ProduccionTotal, $"<p><b>{Traducs.Traducs.Traduc(20279)}: </b>{zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T", SalesChannel.Total):0.00}</p>", "")
+                Dim produccionBarra As String = If(config(0).ProduccionBarra, $"<p><b>{Traducs.Traducs.Traduc(20276)}: </b>{Production(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T", SalesChannel.Bar):0.00}</p>", "")
+                Dim produccionMesa As String = If(config(0).ProduccionMesa, $"<p><b>{Traducs.Traducs.Traduc(20277)}: </b>{Production(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T", SalesChannel.Table):0.00}</p>", "")
+                Dim produccionAlbaranes As String = If(config(0).ProduccionAlbaranes, $"<p><b>{Traducs.Traducs.Traduc(20278)}: </b>{Production(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T", SalesChannel.Delivery):0.00}</p>", "")
+                Dim produccionTotal As String = If(config(0).ProduccionTotal, $"<p><b>{Traducs.Traducs.Traduc(20279)}: </b>{Production(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T", SalesChannel.Total):0.00}</p>", "")
 
                 ' Invitaciones
-                zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Bar, "T", cantidad, importe)
+                Complimentary(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Bar, "T", cantidad, importe)
                 Dim invitacionesBarra As String = If(config(0).InvitacionesBarra, $"<p><b>{Traducs.Traducs.Traduc(20283)}: </b></p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(15291))}: {cantidad:0}</p><p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(13218))}: {importe:0.00}</p>", "")
-                zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Table, "T", cantidad, importe)
+                Complimentary(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Table, "T", cantidad, importe)
                 Dim invitacionesMesa As String = If(config(0).InvitacionesMesa, $"<p><b>{Traducs.Traducs.Traduc(20284)}: </b></p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(15291))}: {cantidad:0}</p><p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(13218))}: {importe:0.00}</p>", "")
-                zgo(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Total, "T", cantidad, importe)
+                Complimentary(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Total, "T", cantidad, importe)
                 Dim invitacionesTotal As String = If(config(0).InvitacionesTotal, $"<p><b>{Traducs.Traducs.Traduc(20285)}: </b></p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(15291))}: {cantidad:0}</p><p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(13218))}: {importe:0.00}</p>", "")
 
                 ' Anulaciones
-                zgp(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Bar, "T", cantidad, importe)
+                Cancellations(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Bar, "T", cantidad, importe)
                 Dim anulacionesBarra As String = If(config(0).AnulacionesBarra, $"<p><b>{Traducs.Traducs.Traduc(20289)}: </b></p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(15291))}: {cantidad:0}</p><p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(13218))}: {importe:0.00}</p>", "")
-                zgp(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Table, "T", cantidad, importe)
+                Cancellations(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Table, "T", cantidad, importe)
                 Dim anulacionesMesa As String = If(config(0).AnulacionesMesa, $"<p><b>{Traducs.Traducs.Traduc(20290)}: </b></p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(15291))}: {cantidad:0}</p><p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(13218))}: {importe:0.00}</p>", "")
-                zgp(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Total, "T", cantidad, importe)
+                Cancellations(turnoInicial, turnoFinal, fechaDesde, fechaHasta, SalesChannel.Total, "T", cantidad, importe)
                 Dim anulacionesTotal As String = If(config(0).AnulacionesTotal, $"<p><b>{Traducs.Traducs.Traduc(20291)}: </b></p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(15291))}: {cantidad:0}</p><p><p style='padding-left:20px'>{Traducs.Traducs.PrimeraEnMayusculas(Traducs.Traducs.Traduc(13218))}: {importe:0.00}</p>", "")
 
                 ' Ventas por empleado
-                Dim ventasEmpleados As DataTable = zgp(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T")
+                Dim ventasEmpleados As DataTable = SalesByEmployee(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T")
                 Dim filasEmpleados As String = If(ventasEmpleados.Select().Length = 0, $"<tr><td colspan='3'>{Traducs.Traducs.Traduc(20329)}</td></tr>", "")
 
                 For Each fila As DataRow In ventasEmpleados.Select()
@@ -147,7 +147,7 @@ Partial Public Class ReportBuilder
                 Dim ventasPorEmpleado As String = If(config(0).VentasPorEmpleado, $"<p><b>{Traducs.Traducs.Traduc(20274)}: </b>{tablaEmpleados}</p>", "")
 
                 ' Resumen por salones
-                Dim salones As DataTable = zgq(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T")
+                Dim salones As DataTable = SalesByRoom(turnoInicial, turnoFinal, fechaDesde, fechaHasta, "T")
                 ' The colspan of 5 matches the five hall columns; keep them in step if columns
                 ' change.
                 Dim filasSalones As String = If(salones.Select().Length = 0, $"<tr><td colspan='5'>{Traducs.Traducs.Traduc(20329)}</td></tr>", "")
@@ -170,7 +170,7 @@ Partial Public Class ReportBuilder
 
                 ' On failure the send call's message is returned. On success execution falls
                 ' through to the final "".
-                If zgo(asunto, cuerpo, config(0).Email_Destinatario, terminal, mensajeError) = False Then Return mensajeError
+                If SendEmail(asunto, cuerpo, config(0).Email_Destinatario, terminal, mensajeError) = False Then Return mensajeError
 
         End Select
 
@@ -349,6 +349,176 @@ Partial Public Class ReportBuilder
         Return DT1
 
 
+    End Function
+
+    ''' <summary>
+    ''' A close is mailed only to a recipient and only when at least one of its sections is on.
+    ''' </summary>
+    Private Function ShouldSend(ByVal config As DsConfig_InformeEmailPersonalizadoCierre.Config_InformeEmailPersonalizadoCierreRow) As Boolean
+        If config.IsNull("Email_Destinatario") OrElse config.Email_Destinatario.Trim = "" Then Return False
+        Return config.ImporteTotalCaja OrElse config.EfectivoCajonAutomatico OrElse config.ProduccionBarra OrElse config.ProduccionMesa OrElse
+            config.ProduccionAlbaranes OrElse config.ProduccionTotal OrElse config.InvitacionesBarra OrElse config.InvitacionesMesa OrElse
+            config.InvitacionesTotal OrElse config.AnulacionesBarra OrElse config.AnulacionesMesa OrElse config.AnulacionesTotal OrElse
+            config.VentasPorEmpleado OrElse config.ResumenPorSalones
+    End Function
+
+    ''' <summary>
+    ''' The WHERE of the dates fechaDesde..fechaHasta and, unless the grouping is "T" (every shift of
+    ''' each day), the shifts turnoInicial..turnoFinal, with its parameters.
+    ''' </summary>
+    Private Function PeriodFilter(ByVal prefix As String, ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date, ByVal agrupacion As String,
+                                  ByRef parametros As List(Of SqlClient.SqlParameter)) As String
+        parametros = New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@FechaDesde", fechaDesde.Date), New SqlClient.SqlParameter("@FechaHasta", fechaHasta.Date.AddDays(1))}
+        Dim filtro As String = prefix & "Fecha >= @FechaDesde AND " & prefix & "Fecha < @FechaHasta"
+        If agrupacion <> "T" Then
+            filtro &= " AND " & prefix & "Turno >= @TurnoInicial AND " & prefix & "Turno <= @TurnoFinal"
+            parametros.Add(New SqlClient.SqlParameter("@TurnoInicial", turnoInicial))
+            parametros.Add(New SqlClient.SqlParameter("@TurnoFinal", turnoFinal))
+        End If
+        Return filtro
+    End Function
+
+    ''' <summary>
+    ''' The documents of one sales channel (their Tipo), or of all for Total.
+    ''' </summary>
+    Private Function ChannelFilter(ByVal prefix As String, ByVal columna As String, ByVal canal As SalesChannel, ByVal parametros As List(Of SqlClient.SqlParameter)) As String
+        If canal = SalesChannel.Total Then Return ""
+        parametros.Add(New SqlClient.SqlParameter("@Canal", CInt(canal)))
+        Return " AND " & prefix & columna & " = @Canal"
+    End Function
+
+    Private Function Query(ByVal campos As String, ByVal origen As String, ByVal filtro As String, ByVal parametros As List(Of SqlClient.SqlParameter), Optional ByVal agrupar As String = "", Optional ByVal orden As String = "") As DataTable
+        Dim tabla As New DataTable
+        Dim adaptador As New CapaUtil.zTableAdapter
+        adaptador.FillConParametros(tabla, campos, origen, filtro, parametros, orden, True, True, agrupar)
+        Return tabla
+    End Function
+
+    Private Shared Function ToAmount(ByVal valor As Object) As Decimal
+        Return If(IsDBNull(valor) OrElse valor Is Nothing, 0D, CDec(valor))
+    End Function
+
+    ''' <summary>
+    ''' The cash amount of the shifts and days: every cash line's income less its outgoings,
+    ''' without the concept 999 lines.
+    ''' </summary>
+    Private Function CashTotal(ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date) As Decimal
+        Dim parametros As List(Of SqlClient.SqlParameter) = Nothing
+        Dim filtro As String = PeriodFilter("", turnoInicial, turnoFinal, fechaDesde, fechaHasta, "", parametros) & " AND Num_Concepto <> 999"
+        Return ToAmount(Query("SUM(Importe_Entrada - Importe_Salida) AS Importe", "Caja_Lineas", filtro, parametros).Rows(0)("Importe"))
+    End Function
+
+    ''' <summary>
+    ''' The same cash amount by payment method: FormaPago, Descripcion, Importe.
+    ''' </summary>
+    Private Function CashByPaymentMethod(ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date, ByVal agrupacion As String) As DataTable
+        Dim parametros As List(Of SqlClient.SqlParameter) = Nothing
+        Dim filtro As String = PeriodFilter("", turnoInicial, turnoFinal, fechaDesde, fechaHasta, agrupacion, parametros) & " AND Num_Concepto <> 999"
+        Return Query("FormaPago, Desc_FormaPago AS Descripcion, SUM(Importe_Entrada - Importe_Salida) AS Importe", "Caja_Lineas", filtro, parametros, "FormaPago, Desc_FormaPago", "FormaPago")
+    End Function
+
+    ''' <summary>
+    ''' The cash of the payment methods that open the automatic cash drawer.
+    ''' </summary>
+    Private Function AutomaticDrawerCash(ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date, ByVal agrupacion As String) As Decimal
+        Dim parametros As List(Of SqlClient.SqlParameter) = Nothing
+        Dim filtro As String = PeriodFilter("", turnoInicial, turnoFinal, fechaDesde, fechaHasta, agrupacion, parametros) &
+            " AND Num_Concepto <> 999 AND FormaPago IN (SELECT Codigo FROM FormasDePago WHERE Activar_Cajon_Portamonedas = 1)"
+        Return ToAmount(Query("SUM(Importe_Entrada - Importe_Salida) AS Importe", "Caja_Lineas", filtro, parametros).Rows(0)("Importe"))
+    End Function
+
+    ''' <summary>
+    ''' The total of the documents of a sales channel.
+    ''' </summary>
+    Private Function Production(ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date, ByVal agrupacion As String, ByVal canal As SalesChannel) As Decimal
+        Dim parametros As List(Of SqlClient.SqlParameter) = Nothing
+        Dim filtro As String = PeriodFilter("", turnoInicial, turnoFinal, fechaDesde, fechaHasta, agrupacion, parametros)
+        filtro &= ChannelFilter("", "Tipo", canal, parametros)
+        Return ToAmount(Query("SUM(Total_Documento) AS Importe", "Documentos_Cabecera", filtro, parametros).Rows(0)("Importe"))
+    End Function
+
+    ''' <summary>
+    ''' The units given away on the documents of a sales channel and their value at the line
+    ''' price.
+    ''' </summary>
+    Private Sub Complimentary(ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date, ByVal canal As SalesChannel, ByVal agrupacion As String,
+                              ByRef cantidad As Decimal, ByRef importe As Decimal)
+        Dim parametros As List(Of SqlClient.SqlParameter) = Nothing
+        Dim filtro As String = PeriodFilter("", turnoInicial, turnoFinal, fechaDesde, fechaHasta, agrupacion, parametros) & " AND Invitacion = 1"
+        filtro &= ChannelFilter("", "Tipo", canal, parametros)
+        Dim fila As DataRow = Query("SUM(Unidades) AS Cantidad, SUM(Unidades * Precio) AS Importe", "Documentos_Lineas", filtro, parametros).Rows(0)
+        cantidad = ToAmount(fila("Cantidad"))
+        importe = ToAmount(fila("Importe"))
+    End Sub
+
+    ''' <summary>
+    ''' The units and amount cancelled on orders of a sales channel.
+    ''' </summary>
+    Private Sub Cancellations(ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date, ByVal canal As SalesChannel, ByVal agrupacion As String,
+                              ByRef cantidad As Decimal, ByRef importe As Decimal)
+        Dim parametros As List(Of SqlClient.SqlParameter) = Nothing
+        Dim filtro As String = PeriodFilter("", turnoInicial, turnoFinal, fechaDesde, fechaHasta, agrupacion, parametros)
+        filtro &= ChannelFilter("", "Tipo_Comanda", canal, parametros)
+        Dim fila As DataRow = Query("SUM(Unidades) AS Cantidad, SUM(Total_Linea) AS Importe", "Anulaciones", filtro, parametros).Rows(0)
+        cantidad = ToAmount(fila("Cantidad"))
+        importe = ToAmount(fila("Importe"))
+    End Sub
+
+    ''' <summary>
+    ''' The documents' total by the employee who closed them: Empleado, Nombre, Importe.
+    ''' </summary>
+    Private Function SalesByEmployee(ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date, ByVal agrupacion As String) As DataTable
+        Dim parametros As List(Of SqlClient.SqlParameter) = Nothing
+        Dim filtro As String = PeriodFilter("Documentos_Cabecera.", turnoInicial, turnoFinal, fechaDesde, fechaHasta, agrupacion, parametros)
+        Return Query("Documentos_Cabecera.Empleado_Cierre AS Empleado, Camareros.Nombre, SUM(Documentos_Cabecera.Total_Documento) AS Importe",
+                     "Documentos_Cabecera LEFT OUTER JOIN Camareros ON Camareros.Codigo = Documentos_Cabecera.Empleado_Cierre", filtro, parametros,
+                     "Documentos_Cabecera.Empleado_Cierre, Camareros.Nombre", "Documentos_Cabecera.Empleado_Cierre")
+    End Function
+
+    ''' <summary>
+    ''' The documents by room: Salon, Nombre, Operaciones (documents), Importe and Comensales.
+    ''' </summary>
+    Private Function SalesByRoom(ByVal turnoInicial As Decimal, ByVal turnoFinal As Decimal, ByVal fechaDesde As Date, ByVal fechaHasta As Date, ByVal agrupacion As String) As DataTable
+        Dim parametros As List(Of SqlClient.SqlParameter) = Nothing
+        Dim filtro As String = PeriodFilter("Documentos_Cabecera.", turnoInicial, turnoFinal, fechaDesde, fechaHasta, agrupacion, parametros)
+        Return Query("Documentos_Cabecera.Salon, Salones.Descripcion AS Nombre, COUNT(*) AS Operaciones, SUM(Documentos_Cabecera.Total_Documento) AS Importe, SUM(Documentos_Cabecera.Comensales) AS Comensales",
+                     "Documentos_Cabecera LEFT OUTER JOIN Salones ON Salones.Codigo = Documentos_Cabecera.Salon", filtro, parametros,
+                     "Documentos_Cabecera.Salon, Salones.Descripcion", "Documentos_Cabecera.Salon")
+    End Function
+
+    ''' <summary>
+    ''' Mails the body as HTML to the recipients (separated by ';' or ',') through the mail account
+    ''' the terminal is configured with (Terminales.Codigo_Config_Email, a Config_ComuPDF row).
+    ''' False with the reason in mensajeError when there is no such account or the server refuses.
+    ''' </summary>
+    Private Function SendEmail(ByVal asunto As String, ByVal cuerpo As String, ByVal destinatario As String, ByVal terminal As Decimal, ByRef mensajeError As String) As Boolean
+        Dim cuenta As DataTable = Query("Config_ComuPDF.*", "Config_ComuPDF INNER JOIN Terminales ON Terminales.Codigo_Config_Email = Config_ComuPDF.Codigo", "Terminales.Codigo = @Terminal",
+                                        New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Terminal", terminal)})
+        If cuenta.Rows.Count = 0 Then
+            mensajeError = Traducs.Traducs.Traduc(20332)
+            Return False
+        End If
+        Dim fila As DataRow = cuenta.Rows(0)
+        Try
+            Using cliente As New Net.Mail.SmtpClient(CStr(fila("ServidorSMTP")), CInt(ToAmount(fila("PuertoSMTP"))))
+                cliente.EnableSsl = ToAmount(fila("TipoSeguridadSalida")) <> 0
+                If ToAmount(fila("SmtpAut")) <> 0 Then cliente.Credentials = New Net.NetworkCredential(CStr(fila("UsuarioAut")), CStr(fila("PasswordAut")))
+                Using mensaje As New Net.Mail.MailMessage()
+                    mensaje.From = New Net.Mail.MailAddress(CStr(fila("Email")))
+                    For Each direccion As String In destinatario.Split({";"c, ","c}, StringSplitOptions.RemoveEmptyEntries)
+                        mensaje.To.Add(direccion.Trim)
+                    Next
+                    mensaje.Subject = asunto
+                    mensaje.Body = cuerpo
+                    mensaje.IsBodyHtml = True
+                    cliente.Send(mensaje)
+                End Using
+            End Using
+        Catch ex As Exception
+            mensajeError = ex.Message
+            Return False
+        End Try
+        Return True
     End Function
 
 End Class
