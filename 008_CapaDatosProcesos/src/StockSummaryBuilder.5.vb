@@ -1170,4 +1170,78 @@ Partial Public Class StockSummaryBuilder
         End Select
     End Sub
 
+    ''' <summary>
+    ''' The gift units of a supplier's promotion on the article: the pacted price of that supplier
+    ''' and coefficient index (of line linea, any line when 0) whose dates hold fecha gives
+    ''' Uds_Regaladas for every Intervalo_Uds_Regaladas units ordered. For example, 2 free every 10
+    ''' gives 4 for 25 units. Without such a promotion udsRegaladas is left as it is.
+    ''' </summary>
+    Public Shared Sub DevolverUds_Regaladas_Promocion(ByVal linea As Decimal, ByVal proveedor As Decimal, ByVal fecha As Date, ByVal articulo As Decimal, ByVal indiceCoeficiente As Integer,
+                                                      ByVal uds As Decimal, ByRef udsRegaladas As Decimal)
+        Dim pactados As New DataTable("Articulos_PreciosPactados")
+        Dim adaptador As New CapaUtil.zTableAdapter
+        adaptador.FillConParametros(pactados, "Uds_Regaladas, Intervalo_Uds_Regaladas", "Articulos_PreciosPactados",
+                                    "Codigo = @Articulo AND Codigo_Proveedor = @Proveedor AND Numero = @Indice AND (Linea = @Linea OR @Linea = 0) AND Fecha_Inicial <= @Fecha AND Fecha_Final >= @Fecha AND Intervalo_Uds_Regaladas > 0",
+                                    New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Articulo", articulo), New SqlClient.SqlParameter("@Proveedor", proveedor),
+                                    New SqlClient.SqlParameter("@Indice", indiceCoeficiente), New SqlClient.SqlParameter("@Linea", linea), New SqlClient.SqlParameter("@Fecha", fecha.Date)}, "Linea", True, True, "")
+        If pactados.Rows.Count = 0 OrElse IsDBNull(pactados.Rows(0)("Uds_Regaladas")) Then Exit Sub
+        udsRegaladas = Decimal.Truncate(uds / CDec(pactados.Rows(0)("Intervalo_Uds_Regaladas"))) * CDec(pactados.Rows(0)("Uds_Regaladas"))
+    End Sub
+
+    ''' <summary>
+    ''' Whether a delivery-note line of the article is broken down into its recipe: an article that
+    ''' is not inventoriable and has recipe lines. Returns "" or the text of an unknown article.
+    ''' </summary>
+    Public Shared Function ComprobarDesglose(ByVal articulo As Decimal, ByRef desglosado As Boolean) As String
+        Dim art As New ArticuloMantenimiento(True, False, False, False, False, False, False, False, False, False, False)
+        desglosado = False
+        If Not art.Leer(articulo) Then Return Traducs.Traducs.Traduc(4360)
+        desglosado = Not art.Article.Es_Inventariable AndAlso art.TieneEscandallo() AndAlso art.Lin(1).Rows.Count > 0
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The due dates of an amount: numVtos installments, the first diasPrimerVto days after the base
+    ''' date and each next one diasEntreVtos later, the amount shared out with numDecimales decimals
+    ''' and the rounding left on the last one. With payment days (tipoVto "U": the one set, "D":
+    ''' both) each date moves to the next of those days of the month. Nothing without installments.
+    ''' </summary>
+    Public Shared Function CalcularVencimientos(ByVal importe As Decimal, ByVal fechaBase As Date, ByVal numVtos As Decimal, ByVal diasPrimerVto As Decimal, ByVal diasEntreVtos As Decimal,
+                                                ByVal tipoVto As String, ByVal numDecimales As Integer, ByVal diaPago1 As Decimal, ByVal diaPago2 As Decimal) As DueInstallment()
+        If numVtos < 1 Then Return Nothing
+        Dim vencimientos(CInt(numVtos) - 1) As DueInstallment
+        Dim parte As Decimal = Math.Round(importe / numVtos, numDecimales)
+        Dim fecha As Date = fechaBase.AddDays(CDbl(diasPrimerVto))
+        For i As Integer = 0 To vencimientos.Length - 1
+            vencimientos(i) = New DueInstallment
+            vencimientos(i).Importe = If(i = vencimientos.Length - 1, importe - parte * i, parte)
+            Select Case tipoVto
+                Case "U"
+                    vencimientos(i).Vencimiento = SiguienteDiaPago(fecha, If(diaPago1 > 0, diaPago1, diaPago2))
+                Case "D"
+                    Dim fecha1 As Date = SiguienteDiaPago(fecha, diaPago1)
+                    Dim fecha2 As Date = SiguienteDiaPago(fecha, diaPago2)
+                    vencimientos(i).Vencimiento = If(fecha1 < fecha2, fecha1, fecha2)
+                Case Else
+                    vencimientos(i).Vencimiento = fecha
+            End Select
+            fecha = fecha.AddDays(CDbl(diasEntreVtos))
+        Next
+        Return vencimientos
+    End Function
+
+    ''' <summary>
+    ''' The first date on or after fecha that falls on day diaPago of its month (the month's last
+    ''' day when it is shorter).
+    ''' </summary>
+    Private Shared Function SiguienteDiaPago(ByVal fecha As Date, ByVal diaPago As Decimal) As Date
+        Dim mes As New Date(fecha.Year, fecha.Month, 1)
+        Dim candidata As Date = mes.AddDays(Math.Min(CInt(diaPago), Date.DaysInMonth(mes.Year, mes.Month)) - 1)
+        If candidata < fecha.Date Then
+            mes = mes.AddMonths(1)
+            candidata = mes.AddDays(Math.Min(CInt(diaPago), Date.DaysInMonth(mes.Year, mes.Month)) - 1)
+        End If
+        Return candidata
+    End Function
+
 End Class

@@ -8,6 +8,9 @@ End Class
 
 <Serializable>
 Public Class DetailedSale
+  Public Property Code As Decimal
+  Public Property Description As String
+  Public Property Units As Decimal
 End Class
 
 <Serializable>
