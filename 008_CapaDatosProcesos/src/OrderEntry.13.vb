@@ -137,13 +137,13 @@ Partial Public Class OrderEntry
                     Me.IsSplit = True
                     Me.SplitSource = New SalesTotals
 
-                    ' OrElse stops at the first component that fails. Either failure calls puk()
-                    ' with no arguments and clears IsSplit, so a half-built split is not carried
+                    ' OrElse stops at the first component that fails. Either failure calls Clear()
+                    ' and clears IsSplit, so a half-built split is not carried
                     ' on to the pricing.
-                    If Not Me.SplitSource.puk(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
-                    Not Me.SplitSource.puk(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
-                        Me.MessageBoxError(Me.SplitSource.bcuc, False, False)
-                        Me.SplitSource.puk()
+                    If Not Me.SplitSource.AddComponent(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
+                    Not Me.SplitSource.AddComponent(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
+                        Me.MessageBoxError(Me.SplitSource.ErrorMessage, False, False)
+                        Me.SplitSource.Clear()
                         Me.IsSplit = False
                         Exit Sub
                     Else
@@ -159,12 +159,12 @@ Partial Public Class OrderEntry
                     Me._isSplitActive = True
                     Me.MergeSource = New SummaryTotals
 
-                    ' Same pattern as Piezas: on failure pwf() is called without arguments and
+                    ' Same pattern as Piezas: on failure Clear() is called and
                     ' _isSplitActive is cleared before leaving.
-                    If Not Me.MergeSource.pwf(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
-                    Not Me.MergeSource.pwf(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
-                        Me.MessageBoxError(Me.MergeSource.bcvl, False, False)
-                        Me.MergeSource.pwf()
+                    If Not Me.MergeSource.AddComponent(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
+                    Not Me.MergeSource.AddComponent(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
+                        Me.MessageBoxError(Me.MergeSource.ErrorMessage, False, False)
+                        Me.MergeSource.Clear()
                         Me._isSplitActive = False
                         Exit Sub
                     Else
@@ -207,13 +207,13 @@ Partial Public Class OrderEntry
             ' pair goes in the Aux fields. Temporary price and tax code are set only for a plain
             ' article.
             If Me.IsSplit Then
-                .ProfileArticleRow = Me.SplitSource.bcuh
-                .ArticleRow = Me.SplitSource.bcui
+                .ProfileArticleRow = Me.SplitSource.ProfileRow
+                .ArticleRow = Me.SplitSource.ArticleRow
                 .AuxProfileArticleRow = ArticuloPerfil
                 .AuxArticleRow = Tpv_Articulo
             ElseIf Me.IsCustomerLinked Then
-                .ProfileArticleRow = Me.MergeSource.bcvo
-                .ArticleRow = Me.MergeSource.bcvp
+                .ProfileArticleRow = Me.MergeSource.ProfileRow
+                .ArticleRow = Me.MergeSource.ArticleRow
                 .AuxProfileArticleRow = ArticuloPerfil
                 .AuxArticleRow = Tpv_Articulo
             Else

@@ -584,14 +584,14 @@ Partial Public Class OrderEntry
                 ' from SplitSource or MergeSource and the added article goes into the Aux rows.
                 ' TemporaryPriceRow and TaxCode are set only for a plain article.
                 If IsSplit Then
-                    CandidatoInicioPedido.ProfileArticleRow = SplitSource.bcuh
-                    CandidatoInicioPedido.ArticleRow = SplitSource.bcui
+                    CandidatoInicioPedido.ProfileArticleRow = SplitSource.ProfileRow
+                    CandidatoInicioPedido.ArticleRow = SplitSource.ArticleRow
                     CandidatoInicioPedido.AuxProfileArticleRow = PerfilArticulosRow
                     CandidatoInicioPedido.AuxArticleRow = ArticulosRow
                 Else
                     If IsCustomerLinked Then
-                        CandidatoInicioPedido.ProfileArticleRow = MergeSource.bcvo
-                        CandidatoInicioPedido.ArticleRow = MergeSource.bcvp
+                        CandidatoInicioPedido.ProfileArticleRow = MergeSource.ProfileRow
+                        CandidatoInicioPedido.ArticleRow = MergeSource.ArticleRow
                         CandidatoInicioPedido.AuxProfileArticleRow = PerfilArticulosRow
                         CandidatoInicioPedido.AuxArticleRow = ArticulosRow
                     Else
@@ -647,14 +647,14 @@ Partial Public Class OrderEntry
             ' Same precedence and row placement as in the customer-order candidate, and the two
             ' blocks must stay aligned.
             If IsSplit Then
-                CandidatoInicio2.ProfileArticleRow = SplitSource.bcuh
-                CandidatoInicio2.ArticleRow = SplitSource.bcui
+                CandidatoInicio2.ProfileArticleRow = SplitSource.ProfileRow
+                CandidatoInicio2.ArticleRow = SplitSource.ArticleRow
                 CandidatoInicio2.AuxProfileArticleRow = PerfilArticulosRow
                 CandidatoInicio2.AuxArticleRow = ArticulosRow
             Else
                 If IsCustomerLinked Then
-                    CandidatoInicio2.ProfileArticleRow = MergeSource.bcvo
-                    CandidatoInicio2.ArticleRow = MergeSource.bcvp
+                    CandidatoInicio2.ProfileArticleRow = MergeSource.ProfileRow
+                    CandidatoInicio2.ArticleRow = MergeSource.ArticleRow
                     CandidatoInicio2.AuxProfileArticleRow = PerfilArticulosRow
                     CandidatoInicio2.AuxArticleRow = ArticulosRow
                 Else

@@ -364,25 +364,25 @@ Partial Public Class OrderEntry
     ' of 1.60 give 2.00. Because this is an ElseIf, the split branch wins when IsCustomerLinked is
     ' also true.
     If IsSplit Then
-      plu = SplitSource.bcuf
-      auxComboPlu = SplitSource.bcug
-      baseDescription = zRutinas.Left(SplitSource.bcur, 15, False)
-      auxDescription = zRutinas.Left(SplitSource.bcus, 15, False)
-      description = zRutinas.Left(SplitSource.bcup, 40, False)
-      ticketDescription = zRutinas.Left(SplitSource.bcuq, 40, False)
+      plu = SplitSource.Plu
+      auxComboPlu = SplitSource.AuxPlu
+      baseDescription = zRutinas.Left(SplitSource.BaseDescription, 15, False)
+      auxDescription = zRutinas.Left(SplitSource.AuxDescription, 15, False)
+      description = zRutinas.Left(SplitSource.CombinedDescription, 40, False)
+      ticketDescription = zRutinas.Left(SplitSource.TicketDescription, 40, False)
       kitchenDescription = ticketDescription
       displayDescription = ticketDescription
       proportionPlu = plu
-      department = SplitSource.bcul
-      mainDepartment = SplitSource.bcum
+      department = SplitSource.Department
+      mainDepartment = SplitSource.MainDepartment
       auxComboDepartment = SplitSource.NetTotal
       auxComboMainDepartment = SplitSource.GrossTotal
-      Dim splitTax As KeyValuePair(Of Decimal, Decimal) = SplitSource.bcvg
+      Dim splitTax As KeyValuePair(Of Decimal, Decimal) = SplitSource.Tax
       taxCode = splitTax.Key
       taxRate = splitTax.Value
       printLevel = SplitSource.CashTotal
       groupingType = SplitSource.CardTotal
-      auxPrinters = SplitSource.bcut
+      auxPrinters = SplitSource.AuxPrinters
       baseComboTheoreticalPrice = priceCalculator.Result.rsc
       auxComboTheoreticalPrice = priceCalculator.Result.rsd
       baseComboAverageCost = zDecimales.FPrecioAlmacen(SplitSource.VoucherTotal)
@@ -392,7 +392,7 @@ Partial Public Class OrderEntry
       auxComboLastCost = zDecimales.FPrecioAlmacen(SplitSource.TipTotal)
       lastCost = zDecimales.FPrecioAlmacen((baseComboLastCost + auxComboLastCost) / 2D)
 
-      If SplitSource.bcva Then
+      If SplitSource.HasPoints Then
         extraPoints = SplitSource.ChangeTotal
         pointsPerAmount = SplitSource.RefundTotal
         giftPointsPerPoints = SplitSource.RoundingTotal
@@ -402,32 +402,32 @@ Partial Public Class OrderEntry
         giftPointsPerPoints = 0D
       End If
 
-      If SplitSource.bcve Then
+      If SplitSource.IsGift Then
         giftPointsRequired = SplitSource.BalanceDue
       Else
         giftPointsRequired = 0D
       End If
 
     ElseIf IsCustomerLinked Then
-      plu = MergeSource.bcvm
-      secondHalfPlu = MergeSource.bcvn
-      baseDescription = zRutinas.Left(MergeSource.bcvz, 15, False)
-      auxDescription = zRutinas.Left(MergeSource.bcwa, 15, False)
-      description = zRutinas.Left(MergeSource.bcvy, 40, False)
+      plu = MergeSource.Plu
+      secondHalfPlu = MergeSource.SecondHalfPlu
+      baseDescription = zRutinas.Left(MergeSource.BaseDescription, 15, False)
+      auxDescription = zRutinas.Left(MergeSource.AuxDescription, 15, False)
+      description = zRutinas.Left(MergeSource.CombinedDescription, 40, False)
       ticketDescription = description
       kitchenDescription = description
       displayDescription = description
       proportionPlu = plu
-      department = MergeSource.bcvu
-      mainDepartment = MergeSource.bcvv
+      department = MergeSource.Department
+      mainDepartment = MergeSource.MainDepartment
       auxComboDepartment = MergeSource.SummaryNet
       auxComboMainDepartment = MergeSource.SummaryGross
-      Dim mergeTax As KeyValuePair(Of Decimal, Decimal) = MergeSource.bcwm
+      Dim mergeTax As KeyValuePair(Of Decimal, Decimal) = MergeSource.Tax
       taxCode = mergeTax.Key
       taxRate = mergeTax.Value
       printLevel = MergeSource.SummaryCash
       groupingType = MergeSource.SummaryCard
-      auxPrinters = MergeSource.bcwb
+      auxPrinters = MergeSource.AuxPrinters
       baseComboTheoreticalPrice = priceCalculator.Result.rsc
       auxComboTheoreticalPrice = priceCalculator.Result.rsd
       baseComboAverageCost = zDecimales.FPrecioAlmacen(MergeSource.SummaryVoucher)
@@ -437,25 +437,25 @@ Partial Public Class OrderEntry
       auxComboLastCost = zDecimales.FPrecioAlmacen(MergeSource.SummaryTip)
       lastCost = zDecimales.FPrecioAlmacen((baseComboLastCost + auxComboLastCost) / 2D)
 
-      If MergeSource.bcwi Then
+      If MergeSource.HasPoints Then
         extraPoints = MergeSource.SummaryChange
-        pointsPerAmount = MergeSource.pwf(baseComboTheoreticalPrice, auxComboTheoreticalPrice)
-        giftPointsPerPoints = MergeSource.pwf(baseComboTheoreticalPrice, auxComboTheoreticalPrice, pointsPerAmount)
+        pointsPerAmount = MergeSource.PointsPerAmount(baseComboTheoreticalPrice, auxComboTheoreticalPrice)
+        giftPointsPerPoints = MergeSource.GiftPointsPerPoints(baseComboTheoreticalPrice, auxComboTheoreticalPrice, pointsPerAmount)
       Else
         extraPoints = 0D
         pointsPerAmount = 0D
         giftPointsPerPoints = 0D
       End If
 
-      If MergeSource.bcwk Then
+      If MergeSource.IsGift Then
         giftPointsRequired = MergeSource.SummaryRefund
       Else
         giftPointsRequired = 0D
       End If
 
       breakdownType = CType(2, TiposDesgloseComandas)
-      breakdownCode = MergeSource.bcvs
-      secondHalfBreakdownCode = MergeSource.bcvt
+      breakdownCode = MergeSource.BreakdownCode
+      secondHalfBreakdownCode = MergeSource.SecondHalfBreakdownCode
     End If
 
     descriptionModified = False
