@@ -87,7 +87,7 @@ Partial Public Class StockSummaryBuilder
 			' A document that cannot be read is skipped without any message. The same holds for
 			' every replay loop below.
 			If ClaseStocksIni.Leer(CodAlmacen) Then
-				ClaseStocksIni.ajtg(True)
+				ClaseStocksIni.ActualizarStock(Nothing)
 			End If
 		Next
 
@@ -164,7 +164,7 @@ Partial Public Class StockSummaryBuilder
 			' document number. Regularizations, manufacturing and lot transfers below work the
 			' same way.
 			If ClaseTraspasoAlm.Leer(FechaTraspaso) Then
-				MensError = ClaseTraspasoAlm.akhn(True)
+				MensError = ClaseTraspasoAlm.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 				End If
@@ -202,7 +202,7 @@ Partial Public Class StockSummaryBuilder
 			FechaFabric = RLinFab.Fecha
 			_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8741), FechaFabric))
 			If ClaseFabricac.Leer(FechaFabric) Then
-				MensError = ClaseFabricac.aigt(True)
+				MensError = ClaseFabricac.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 				End If
@@ -221,7 +221,7 @@ Partial Public Class StockSummaryBuilder
 			FechaLoteTrasp = RLinLtT.Fecha
 			_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8742), FechaLoteTrasp))
 			If ClaseLtsTraspas.Leer(FechaLoteTrasp) Then
-				MensError = ClaseLtsTraspas.aiqo(True)
+				MensError = ClaseLtsTraspas.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 				End If
@@ -461,7 +461,7 @@ Partial Public Class StockSummaryBuilder
 		For Each RLin As CapaDatos_Stocks.DsStockInicial.StockInicial_CabeceraRow In b_StockInic.Select
 			CodAlmacen = RLin.Almacen
 			If ClaseStocksIni.Leer(CodAlmacen) Then
-				ClaseStocksIni.ajth(ArticulosAfectados)
+				ClaseStocksIni.ActualizarStock(ArticulosAfectados)
 			End If
 		Next
 
@@ -496,7 +496,7 @@ Partial Public Class StockSummaryBuilder
 		For Each RLinPost As CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_CabeceraRow In b_TraspasoAlmacenes_Cabecera.Select
 			FechaTraspaso = RLinPost.Fecha
 			If TraspAlmacenesCPost.Leer(FechaTraspaso) Then
-				MensError = TraspAlmacenesCPost.akho(ArticulosAfectados)
+				MensError = TraspAlmacenesCPost.ActualizarStock(ArticulosAfectados)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, MessageBoxStyles.EstiloBasico.CompraVenta, 0, False)
 				End If

@@ -744,7 +744,7 @@ Partial Public Class StockSummaryBuilder
     ''' Adds each lot stock change to the stored lot line of its article, lot and warehouse,
     ''' creating it when missing. Returns "" or the error text.
     ''' </summary>
-    Private Shared Function SaveLotStock(ByVal lots As StockLotes_LineasDataTable) As String
+    Friend Shared Function SaveLotStock(ByVal lots As StockLotes_LineasDataTable) As String
         If lots Is Nothing Then Return ""
         Dim adapter As New CapaUtil.zTableAdapter
         For Each change As StockLotes_LineasRow In lots.Select
@@ -765,8 +765,7 @@ Partial Public Class StockSummaryBuilder
 
     ''' <summary>
     ''' Adds each size and colour stock change to the article's TyC stock in that warehouse (SA),
-    ''' counting the units taken out as sold (UV), and creates the stock line when missing. Returns
-    ''' "" or the error text.
+    ''' creating the stock line when missing. Returns "" or the error text.
     ''' </summary>
     Private Shared Function SaveTyCStock(ByVal changes As CapaDatos_Stocks.DsTyC.DTStockTyCDataTable) As String
         If changes Is Nothing Then Return ""
@@ -785,13 +784,11 @@ Partial Public Class StockSummaryBuilder
                 line("D2") = change.D2
                 line("D3") = change.D3
                 line("SA") = 0D
-                line("UV") = 0D
                 stored.Rows.Add(line)
             Else
                 line = stored.Rows(0)
             End If
             line("SA") = If(IsDBNull(line("SA")), 0D, CDec(line("SA"))) + change.Uds
-            line("UV") = If(IsDBNull(line("UV")), 0D, CDec(line("UV"))) - change.Uds
             adapter.Update(stored)
             If adapter.ErrorDescripcion <> "" Then Return adapter.ErrorDescripcion
         Next
