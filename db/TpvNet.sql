@@ -4181,6 +4181,17 @@ CREATE TABLE [dbo].[Fabricacion_Cabecera] (
 )
 GO
 
+CREATE TABLE [dbo].[Fabricacion_Lineas] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Observaciones] varchar(255) NULL,
+    CONSTRAINT [PK_Fabricacion_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Fabricaciones_Cabecera] (
     [Fecha] datetime NOT NULL,
     CONSTRAINT [PK_Fabricaciones_Cabecera] PRIMARY KEY ([Fecha])

@@ -105,6 +105,78 @@ Partial Public Class SalesDataLoader
     Private ReadOnly objDsFabricacion_Cabecera As CapaDatos_Stocks.DsFabricacion.Fabricacion_CabeceraDataTable
     Private ReadOnly objDsFabricacion_Lineas As CapaDatos_Stocks.DsFabricacion.Fabricacion_LineasDataTable
 
+    Private ReadOnly objdsControlFiscal_ResultadoFirma As New CapaDatosProcesos.DsControlFiscal.ControlFiscal_ResultadoFirmaDataTable
+
+    ''' <summary>
+    ''' Every table the loader can add to the package starts as a new, empty instance of its own.
+    ''' </summary>
+    Public Sub New()
+        objDsClientes = New CapaDatos.DsClientes.ClientesDataTable
+        objDsCliente_Empleados = New CapaDatos.DsClientes.Cliente_EmpleadosDataTable
+        objDsClientes_Delegaciones = New CapaDatos.DsClientes.Clientes_DelegacionesDataTable
+        objDsClientes_PersonasContacto = New CapaDatos.DsClientes.Clientes_PersonasContactoDataTable
+        objDsClientes_PreciosPactadosArticulos = New CapaDatos.DsClientes.Clientes_PreciosPactadosArticulosDataTable
+        objDsClientes_SDO = New CapaDatos.DsClientesSDO.Clientes_SDODataTable
+        objDsSeries_Tpv = New CapaDatos.DsSeriesTpv.SeriesTpvDataTable
+        objDsDocumentos_Cabecera = New CapaDatos.DsDocumentos.Documentos_CabeceraDataTable
+        objDsDocumentos_Pagos = New CapaDatos.DsDocumentos.Documentos_PagosDataTable
+        objDsDocumentos_Lineas = New CapaDatos.DsDocumentos.Documentos_LineasDataTable
+        objDsDocumentos_Fastfood = New CapaDatos.DsDocumentos.Documentos_FastfoodDataTable
+        objDsDocumentos_Menus = New CapaDatos.DsDocumentos.Documentos_MenusDataTable
+        objDsDocumentos_Suplementos = New CapaDatos.DsDocumentos.Documentos_SuplementosDataTable
+        objDsDocumentos_Tratamientos = New CapaDatos.DsDocumentos.Documentos_TratamientosDataTable
+        objDsDocumentos_Packs = New CapaDatos.DsDocumentos.Documentos_PacksDataTable
+        objDsResumenVentas_Cabecera = New CapaDatos_Stocks.DsResumenVentas.ResumenVentas_CabeceraDataTable
+        objDsResumenVentas_Lineas = New CapaDatos_Stocks.DsResumenVentas.ResumenVentas_LineasDataTable
+        objDsResumenVentas_Sublineas = New CapaDatos_Stocks.DsResumenVentas.ResumenVentas_SublineasDataTable
+        objDsCajas_Arqueo = New CapaDatos.DsCaja.Caja_ArqueoDataTable
+        objDsCajas_Lineas = New CapaDatos.DsCaja.Caja_LineasDataTable
+        objDsCajas_SubLineas = New CapaDatos.DsCaja.Caja_SubLineasDataTable
+        objDsCajas_LineasArqueo = New CapaDatos.DsCaja.Caja_LineasArqueoDataTable
+        objDsAnulaciones = New CapaDatos.DsAnulaciones.AnulacionesDataTable
+        objDsAnulaciones_Auxiliares = New CapaDatos.DsAnulacionesAuxiliares.Anulaciones_AuxiliaresDataTable
+        objDsAperturasCajon = New CapaDatos.DsAperturasCajon.AperturasCajonDataTable
+        objDsHistoricoTraspasosMesas = New CapaDatos.DsHistoricoTraspasosMesas.HistoricoTraspasosMesasDataTable
+        objDsControlPresencia = New CapaDatos.DsControlPresencia.Control_PresenciaDataTable
+        objDsPedidos_Cabecera = New CapaDatos_Stocks.DsPedidos.Pedidos_CabeceraDataTable
+        objDsPedidos_Lineas = New CapaDatos_Stocks.DsPedidos.Pedidos_LineasDataTable
+        objDsPedidos_Sublineas_TyC = New CapaDatos_Stocks.DsPedidos.Pedidos_Sublineas_TyCDataTable
+        objDsAlbaranesC_Cabecera = New CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraDataTable
+        objDsAlbaranesC_Lineas = New CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_LineasDataTable
+        objDsAlbaranesC_Sublineas = New CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_SublineasDataTable
+        objDsAlbaranesC_Sublineas_TyC = New CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_Sublineas_TyCDataTable
+        objDsFacturasC_Cabecera = New CapaDatos_Stocks.DsFacturasC.FacturasC_CabeceraDataTable
+        objDsFacturasC_Lineas = New CapaDatos_Stocks.DsFacturasC.FacturasC_LineasDataTable
+        objDsFacturasC_Vtos = New CapaDatos_Stocks.DsFacturasC.FacturasC_VtosDataTable
+        objDsRegularizaciones_Cabecera = New CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_CabeceraDataTable
+        objDsRegularizaciones_Lineas = New CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_LineasDataTable
+        objDsRegularizaciones_Sublineas = New CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_SublineasDataTable
+        objDsRegularizaciones_Sublineas_TyC = New CapaDatos_Stocks.DsRegularizaciones.Regularizaciones_Sublineas_TyCDataTable
+        objDsTraspasoAlmacenes_Cabecera = New CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_CabeceraDataTable
+        objDsTraspasoAlmacenes_Lineas = New CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_LineasDataTable
+        objDsTraspasoAlmacenes_Sublineas = New CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_SublineasDataTable
+        objDsTraspasoAlmacenes_Sublineas_TyC = New CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_Sublineas_TyCDataTable
+        objDsPedidosCentral_Cabecera = New CapaDatos_Stocks.DsPedidosCentral.PedidosCentral_CabeceraDataTable
+        objDsPedidosCentral_Lineas = New CapaDatos_Stocks.DsPedidosCentral.PedidosCentral_LineasDataTable
+        objDsFacturasVenta_Cabecera = New CapaDatos_Gestion.DsFacturasGestion.FacturasVenta_CabeceraDataTable
+        objDsFacturasVenta_Lineas = New CapaDatos_Gestion.DsFacturasGestion.FacturasVenta_LineasDataTable
+        objDsFacturasVenta_Vtos = New CapaDatos_Gestion.DsFacturasGestion.FacturasVenta_VtoDataTable
+        objDsAlbaranesVenta_Cabecera = New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraDataTable
+        objDsAlbaranesVenta_Lineas = New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_LineasDataTable
+        objDsAlbaranesVenta_Sublineas_TyC = New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_Sublineas_TyCDataTable
+        objDsAlbaranesVenta_Sublineas_Stock = New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_SubLineas_StockDataTable
+        objDsAlbaranesVentaFactura_Cabecera = New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_CabeceraDataTable
+        objDsAlbaranesVentaFactura_Lineas = New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_LineasDataTable
+        objDsAlbaranesVentaFactura_Sublineas_TyC = New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_Sublineas_TyCDataTable
+        objDsAlbaranesVentaFactura_Sublineas_Stock = New CapaDatos_Gestion.DsAlbaranesGestion.AlbaranesVenta_SubLineas_StockDataTable
+        objDsPedidosGestion_Cabecera = New CapaDatos_Gestion.DsPedidosGestion.PedidosVenta_CabeceraDataTable
+        objDsPedidosGestion_Lineas = New CapaDatos_Gestion.DsPedidosGestion.PedidosVenta_LineasDataTable
+        objDsPedidosGestion_Sublineas_TyC = New CapaDatos_Gestion.DsPedidosGestion.PedidosVenta_SubLineas_TyCDataTable
+        objDsSeries = New CapaDatos.DsSeries.SeriesDataTable
+        objDsFabricacion_Cabecera = New CapaDatos_Stocks.DsFabricacion.Fabricacion_CabeceraDataTable
+        objDsFabricacion_Lineas = New CapaDatos_Stocks.DsFabricacion.Fabricacion_LineasDataTable
+    End Sub
+
     Public Sub ImportSales(ByVal ColTerm As List(Of Decimal), ByVal Offline As Boolean)
         ' With an empty list nothing is loaded and Parametros.Ventas is left as it was.
         If ColTerm.Count >= 1 Then

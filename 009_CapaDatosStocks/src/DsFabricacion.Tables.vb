@@ -8,6 +8,8 @@ Partial Public Class DsFabricacion
 
     Private tableFabricacion_Cabecera As Fabricacion_CabeceraDataTable
 
+    Private tableFabricacion_Lineas As Fabricacion_LineasDataTable
+
     Public Sub New()
         MyBase.New
         Me.BeginInit
@@ -20,6 +22,13 @@ Partial Public Class DsFabricacion
     Public ReadOnly Property Fabricacion_Cabecera() As Fabricacion_CabeceraDataTable
         Get
             Return Me.tableFabricacion_Cabecera
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Fabricacion_Lineas() As Fabricacion_LineasDataTable
+        Get
+            Return Me.tableFabricacion_Lineas
         End Get
     End Property
 
@@ -41,6 +50,12 @@ Partial Public Class DsFabricacion
                 Me.tableFabricacion_Cabecera.InitVars
             End If
         End If
+        Me.tableFabricacion_Lineas = CType(MyBase.Tables("Fabricacion_Lineas"),Fabricacion_LineasDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableFabricacion_Lineas) Is Nothing) Then
+                Me.tableFabricacion_Lineas.InitVars
+            End If
+        End If
     End Sub
 
     Private Sub InitClass()
@@ -51,9 +66,13 @@ Partial Public Class DsFabricacion
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
         Me.tableFabricacion_Cabecera = New Fabricacion_CabeceraDataTable()
         MyBase.Tables.Add(Me.tableFabricacion_Cabecera)
+        Me.tableFabricacion_Lineas = New Fabricacion_LineasDataTable()
+        MyBase.Tables.Add(Me.tableFabricacion_Lineas)
     End Sub
 
     Public Delegate Sub Fabricacion_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Fabricacion_CabeceraRowChangeEvent)
+
+    Public Delegate Sub Fabricacion_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Fabricacion_LineasRowChangeEvent)
 
     Partial Public Class Fabricacion_CabeceraDataTable
         Inherits Global.System.Data.TypedTableBase(Of Fabricacion_CabeceraRow)
@@ -485,6 +504,292 @@ Partial Public Class DsFabricacion
             End Get
         End Property
         
+        Public ReadOnly Property Action() As Global.System.Data.DataRowAction
+            Get
+                Return Me.eventAction
+            End Get
+        End Property
+    End Class
+
+    Partial Public Class Fabricacion_LineasDataTable
+        Inherits Global.System.Data.TypedTableBase(Of Fabricacion_LineasRow)
+
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnCod_Articulo As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
+        Private columnUnidades As Global.System.Data.DataColumn
+
+        Private columnObservaciones As Global.System.Data.DataColumn
+
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "Fabricacion_Lineas"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Cod_ArticuloColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCod_Articulo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnUnidades
+            End Get
+        End Property
+
+        Public ReadOnly Property ObservacionesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObservaciones
+            End Get
+        End Property
+
+        <Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+
+        Public Default ReadOnly Property Item(ByVal index As Integer) As Fabricacion_LineasRow
+            Get
+                Return CType(Me.Rows(index),Fabricacion_LineasRow)
+            End Get
+        End Property
+
+        Public Event Fabricacion_LineasRowChanging As Fabricacion_LineasRowChangeEventHandler
+
+        Public Event Fabricacion_LineasRowChanged As Fabricacion_LineasRowChangeEventHandler
+
+        Public Event Fabricacion_LineasRowDeleting As Fabricacion_LineasRowChangeEventHandler
+
+        Public Event Fabricacion_LineasRowDeleted As Fabricacion_LineasRowChangeEventHandler
+
+        Public Overloads Sub AddFabricacion_LineasRow(ByVal row As Fabricacion_LineasRow)
+            Me.Rows.Add(row)
+        End Sub
+
+        Public Overloads Function AddFabricacion_LineasRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Cod_Articulo As Decimal, ByVal Descripcion As String, ByVal Unidades As Decimal, ByVal Observaciones As String) As Fabricacion_LineasRow
+            Dim rowFabricacion_LineasRow As Fabricacion_LineasRow = CType(Me.NewRow,Fabricacion_LineasRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Cod_Articulo, Descripcion, Unidades, Observaciones}
+            rowFabricacion_LineasRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowFabricacion_LineasRow)
+            Return rowFabricacion_LineasRow
+        End Function
+
+        Public Function FindByCodigoLinea(ByVal Codigo As Decimal, ByVal Linea As Decimal) As Fabricacion_LineasRow
+            Return CType(Me.Rows.Find(New Object() {Codigo, Linea}),Fabricacion_LineasRow)
+        End Function
+
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As Fabricacion_LineasDataTable = CType(MyBase.Clone,Fabricacion_LineasDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New Fabricacion_LineasDataTable()
+        End Function
+
+        Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnCod_Articulo = MyBase.Columns("Cod_Articulo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
+            Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnObservaciones = MyBase.Columns("Observaciones")
+        End Sub
+
+        Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnCod_Articulo = New Global.System.Data.DataColumn("Cod_Articulo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCod_Articulo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnObservaciones = New Global.System.Data.DataColumn("Observaciones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObservaciones)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
+            Me.columnCodigo.AllowDBNull = false
+            Me.columnLinea.AllowDBNull = false
+        End Sub
+
+        Public Function NewFabricacion_LineasRow() As Fabricacion_LineasRow
+            Return CType(Me.NewRow,Fabricacion_LineasRow)
+        End Function
+
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New Fabricacion_LineasRow(builder)
+        End Function
+
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(Fabricacion_LineasRow)
+        End Function
+
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            RaiseEvent Fabricacion_LineasRowChanged(Me, New Fabricacion_LineasRowChangeEvent(CType(e.Row,Fabricacion_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            RaiseEvent Fabricacion_LineasRowChanging(Me, New Fabricacion_LineasRowChangeEvent(CType(e.Row,Fabricacion_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            RaiseEvent Fabricacion_LineasRowDeleted(Me, New Fabricacion_LineasRowChangeEvent(CType(e.Row,Fabricacion_LineasRow), e.Action))
+        End Sub
+
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            RaiseEvent Fabricacion_LineasRowDeleting(Me, New Fabricacion_LineasRowChangeEvent(CType(e.Row,Fabricacion_LineasRow), e.Action))
+        End Sub
+
+        Public Sub RemoveFabricacion_LineasRow(ByVal row As Fabricacion_LineasRow)
+            Me.Rows.Remove(row)
+        End Sub
+    End Class
+
+    Partial Public Class Fabricacion_LineasRow
+        Inherits Global.System.Data.DataRow
+
+        Private tableFabricacion_Lineas As Fabricacion_LineasDataTable
+
+        Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
+            MyBase.New(rb)
+            Me.tableFabricacion_Lineas = CType(Me.Table,Fabricacion_LineasDataTable)
+        End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableFabricacion_Lineas.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'Fabricacion_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFabricacion_Lineas.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableFabricacion_Lineas.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'Fabricacion_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFabricacion_Lineas.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Cod_Articulo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableFabricacion_Lineas.Cod_ArticuloColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Cod_Articulo' in table 'Fabricacion_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFabricacion_Lineas.Cod_ArticuloColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableFabricacion_Lineas.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'Fabricacion_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFabricacion_Lineas.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Property Unidades() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableFabricacion_Lineas.UnidadesColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unidades' in table 'Fabricacion_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFabricacion_Lineas.UnidadesColumn) = value
+            End Set
+        End Property
+
+        Public Property Observaciones() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableFabricacion_Lineas.ObservacionesColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Observaciones' in table 'Fabricacion_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFabricacion_Lineas.ObservacionesColumn) = value
+            End Set
+        End Property
+
+    End Class
+
+    Public Class Fabricacion_LineasRowChangeEvent
+        Inherits Global.System.EventArgs
+
+        Private eventRow As Fabricacion_LineasRow
+
+        Private eventAction As Global.System.Data.DataRowAction
+
+        Public Sub New(ByVal row As Fabricacion_LineasRow, ByVal action As Global.System.Data.DataRowAction)
+            MyBase.New
+            Me.eventRow = row
+            Me.eventAction = action
+        End Sub
+
+        Public ReadOnly Property Row() As Fabricacion_LineasRow
+            Get
+                Return Me.eventRow
+            End Get
+        End Property
+
         Public ReadOnly Property Action() As Global.System.Data.DataRowAction
             Get
                 Return Me.eventAction
