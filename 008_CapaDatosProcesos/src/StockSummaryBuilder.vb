@@ -558,21 +558,21 @@ Partial Public Class StockSummaryBuilder
 
         If Not article.Leer(articleCode) Then Return False
 
-        If article.Article.Activar_Coste_Manual_En_Ventas Then
-            pmc = article.Article.Coste_Manual
-            upc = article.Article.Coste_Manual
+        If Not article.Article.IsNull("Activar_Coste_Manual_En_Ventas") AndAlso article.Article.Activar_Coste_Manual_En_Ventas Then
+            pmc = If(article.Article.IsNull("Coste_Manual"), 0D, article.Article.Coste_Manual)
+            upc = pmc
         ElseIf costMode = 2 Then
             Dim stockLines As New CapaDatos.DsArticulos.Articulos_StockDataTable
             Dim adapter As New CapaUtil.zTableAdapter
             adapter.FillConParametros(stockLines, "*", "Articulos_Stock", "Codigo = @Codigo AND Codigo_Almacen = @Almacen",
                                       New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", articleCode), New SqlClient.SqlParameter("@Almacen", warehouse)}, "Linea", True, True, "")
             If stockLines.Count > 0 Then
-                pmc = stockLines(0).PMC
-                upc = stockLines(0).UPC
+                pmc = If(stockLines(0).IsNull("PMC"), 0D, stockLines(0).PMC)
+                upc = If(stockLines(0).IsNull("UPC"), 0D, stockLines(0).UPC)
             End If
         Else
-            pmc = article.Article.PMC
-            upc = article.Article.UPC
+            pmc = If(article.Article.IsNull("PMC"), 0D, article.Article.PMC)
+            upc = If(article.Article.IsNull("UPC"), 0D, article.Article.UPC)
         End If
 
         If article.Lin(1).Rows.Count > 0 AndAlso article.Article.Uds_Escandalladas <> 0 Then
