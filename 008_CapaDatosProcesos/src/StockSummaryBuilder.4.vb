@@ -87,7 +87,7 @@ Partial Public Class StockSummaryBuilder
 			' A document that cannot be read is skipped without any message. The same holds for
 			' every replay loop below.
 			If ClaseStocksIni.Leer(CodAlmacen) Then
-				ClaseStocksIni.ajtg(True)
+				ClaseStocksIni.ActualizarStock(Nothing)
 			End If
 		Next
 
@@ -164,7 +164,7 @@ Partial Public Class StockSummaryBuilder
 			' document number. Regularizations, manufacturing and lot transfers below work the
 			' same way.
 			If ClaseTraspasoAlm.Leer(FechaTraspaso) Then
-				MensError = ClaseTraspasoAlm.akhn(True)
+				MensError = ClaseTraspasoAlm.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -202,7 +202,7 @@ Partial Public Class StockSummaryBuilder
 			FechaFabric = RLinFab.Fecha
 			_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8741), FechaFabric))
 			If ClaseFabricac.Leer(FechaFabric) Then
-				MensError = ClaseFabricac.aigt(True)
+				MensError = ClaseFabricac.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -221,7 +221,7 @@ Partial Public Class StockSummaryBuilder
 			FechaLoteTrasp = RLinLtT.Fecha
 			_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8742), FechaLoteTrasp))
 			If ClaseLtsTraspas.Leer(FechaLoteTrasp) Then
-				MensError = ClaseLtsTraspas.aiqo(True)
+				MensError = ClaseLtsTraspas.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -251,7 +251,7 @@ Partial Public Class StockSummaryBuilder
 			End With
 		Next
 
-		ajlh()
+		ReplaySalesMovements()
 
 		' Optional last step that reads and saves every article again, after all stock figures
 		' have been rebuilt.
@@ -461,7 +461,7 @@ Partial Public Class StockSummaryBuilder
 		For Each RLin As CapaDatos_Stocks.DsStockInicial.StockInicial_CabeceraRow In b_StockInic.Select
 			CodAlmacen = RLin.Almacen
 			If ClaseStocksIni.Leer(CodAlmacen) Then
-				ClaseStocksIni.ajth(ArticulosAfectados)
+				ClaseStocksIni.ActualizarStock(ArticulosAfectados)
 			End If
 		Next
 
@@ -496,7 +496,7 @@ Partial Public Class StockSummaryBuilder
 		For Each RLinPost As CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_CabeceraRow In b_TraspasoAlmacenes_Cabecera.Select
 			FechaTraspaso = RLinPost.Fecha
 			If TraspAlmacenesCPost.Leer(FechaTraspaso) Then
-				MensError = TraspAlmacenesCPost.akho(ArticulosAfectados)
+				MensError = TraspAlmacenesCPost.ActualizarStock(ArticulosAfectados)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -535,6 +535,29 @@ Partial Public Class StockSummaryBuilder
 			End With
 		Next
 
-		ajli(ArticulosAfectados)
+		ReplaySalesMovements(ArticulosAfectados)
 	End Sub
+
+	''' <summary>
+	''' Books the stored daily sales movements (Ventas_Movimientos_Stock) to stock again, day by
+	''' day, after the counters were cleared: all of them, or only those of the given articles.
+	''' </summary>
+	Private Shared Sub ReplaySalesMovements(Optional ByVal articles As HashSet(Of Decimal) = Nothing)
+		Dim adapter As New CapaUtil.zTableAdapter
+		Dim movements As New CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_StockDataTable
+		adapter.Fill(movements, "*", "Ventas_Movimientos_Stock", "", "Fecha,Almacen,Articulo", True, True, "")
+		Dim stock As New CapaDatos_Stocks.DsStock.DTStockDataTable
+		Dim day As Date = Date.MinValue
+		For Each movement As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_StockRow In movements.Select("", "Fecha")
+			If articles IsNot Nothing AndAlso Not articles.Contains(movement.Articulo) Then Continue For
+			If movement.Fecha <> day AndAlso stock.Count > 0 Then
+				PostStockMovements(stock, MovementKind.Venta, day)
+				stock = New CapaDatos_Stocks.DsStock.DTStockDataTable
+			End If
+			day = movement.Fecha
+			stock.AddDTStockRow(movement.Fecha, movement.Articulo, movement.Almacen, 0, 0, 0, If(movement.IsNull("Uds"), 0D, movement.Uds), 0, 0, 0)
+		Next
+		If stock.Count > 0 Then PostStockMovements(stock, MovementKind.Venta, day)
+	End Sub
+
 End Class
