@@ -3,6 +3,24 @@
 -- 058_CapaDatosCocina and 062_CopiasProgramables: each table and column their statements use, with keys.
 -- The SQL Server stand-in (stubs/SqlServer) creates it in a new database at start.
 
+CREATE TABLE [dbo].[Activacion_RebajasLineasTyC] (
+    [Codigo] decimal(1, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Temporada] varchar(10) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Activacion_RebajasLineasTyC] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Activacion_RebajasTyC] (
+    [Codigo] decimal(1, 0) NOT NULL,
+    [Activar_Rebajas] decimal(1, 0) NULL,
+    [Fecha_Limite_Rebajas] datetime NULL,
+    [Todas_Las_Temporadas] bit NULL,
+    CONSTRAINT [PK_Activacion_RebajasTyC] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Agencias_Transporte] (
     [Codigo] decimal(3, 0) NOT NULL,
     [Nombre] varchar(255) NULL,
@@ -330,6 +348,13 @@ CREATE TABLE [dbo].[AlbaranesVenta_Sublineas_TyC] (
     [Unidades] decimal(14, 5) NULL,
     [Almacen] decimal(6, 0) NULL,
     [Fecha] datetime NULL
+)
+GO
+
+CREATE TABLE [dbo].[Almacenes] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Almacenes] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -771,6 +796,25 @@ CREATE TABLE [dbo].[Articulos] (
 )
 GO
 
+CREATE TABLE [dbo].[Articulos_Alergias] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Alergia] decimal(5, 0) NULL,
+    CONSTRAINT [PK_Articulos_Alergias] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Articulos_Alternativos] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Alternativo] varchar(255) NULL,
+    [Codigo_Proveedor] decimal(6, 0) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Tipo] decimal(1, 0) NULL,
+    CONSTRAINT [PK_Articulos_Alternativos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Articulos_CartaElectronica_Cabecera] (
     [Articulo] decimal(13, 0) NOT NULL,
     [Ruta_Grafico] varchar(255) NULL,
@@ -1067,6 +1111,14 @@ CREATE TABLE [dbo].[Articulos_Perfil] (
 )
 GO
 
+CREATE TABLE [dbo].[Articulos_PerfilSuplementos] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_PerfilSuplementos] decimal(5, 0) NULL,
+    CONSTRAINT [PK_Articulos_PerfilSuplementos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[Articulos_PreciosPactados] (
     [Codigo] decimal(13, 0) NOT NULL,
     [Numero] decimal(2, 0) NOT NULL,
@@ -1145,6 +1197,16 @@ CREATE TABLE [dbo].[Articulos_TyC] (
     [CodigoAlternativo] varchar(255) NULL,
     [CodigoAlternativoBDP] int NULL,
     CONSTRAINT [PK_Articulos_TyC] PRIMARY KEY ([Articulo], [D1], [D2], [D3])
+)
+GO
+
+CREATE TABLE [dbo].[Articulos_TyC_Definicion] (
+    [Codigo] decimal(13, 0) NOT NULL,
+    [NumD] decimal(1, 0) NOT NULL,
+    [IdLinea] decimal(5, 0) NOT NULL,
+    [Posicion_Visual] decimal(5, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Articulos_TyC_Definicion] PRIMARY KEY ([Codigo], [NumD], [IdLinea])
 )
 GO
 
@@ -1447,6 +1509,22 @@ CREATE TABLE [dbo].[Camareros_ExtrasControlPresencia] (
     [CampoNumerico] decimal(18, 0) NULL,
     [CampoString] varchar(255) NULL,
     CONSTRAINT [PK_Camareros_ExtrasControlPresencia] PRIMARY KEY ([Camarero], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[CambiosIVA_Lineas] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Nlinea] decimal(5, 0) NOT NULL,
+    [Codigo_Iva] decimal(3, 0) NULL,
+    [Iva] decimal(5, 2) NULL,
+    [Recargo] decimal(5, 2) NULL,
+    [Codigo_IvaNuevo] decimal(3, 0) NULL,
+    [IvaNuevo] decimal(5, 2) NULL,
+    [RecargoNuevo] decimal(5, 2) NULL,
+    [Aumento] decimal(5, 2) NULL,
+    [Redondear] decimal(14, 5) NULL,
+    [PorExceso] bit NULL,
+    CONSTRAINT [PK_CambiosIVA_Lineas] PRIMARY KEY ([Codigo], [Nlinea])
 )
 GO
 
@@ -2872,6 +2950,22 @@ CREATE TABLE [dbo].[Config_HandyTablet] (
 )
 GO
 
+CREATE TABLE [dbo].[Config_ImpresionSegundoDocumento] (
+    [Codigo] decimal(1, 0) NOT NULL,
+    [Activar] bit NULL,
+    [Importe] decimal(14, 5) NULL,
+    [HoraIni] datetime NULL,
+    [HoraFin] datetime NULL,
+    [Diseno_TB] varchar(255) NULL,
+    [Diseno_TM] varchar(255) NULL,
+    [Comentario_1] varchar(255) NULL,
+    [Comentario_2] varchar(255) NULL,
+    [Comentario_3] varchar(255) NULL,
+    [Comentario_4] varchar(255) NULL,
+    CONSTRAINT [PK_Config_ImpresionSegundoDocumento] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Config_InformeEmailPersonalizadoCierre] (
     [Terminal] decimal(5, 0) NOT NULL,
     [ImporteTotalCaja] bit NULL,
@@ -4202,6 +4296,23 @@ CREATE TABLE [dbo].[Fabricacion_Cabecera] (
 )
 GO
 
+CREATE TABLE [dbo].[Fabricacion_Lineas] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    [Unidades] decimal(14, 5) NULL,
+    [Observaciones] varchar(255) NULL,
+    CONSTRAINT [PK_Fabricacion_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Fabricaciones_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    CONSTRAINT [PK_Fabricaciones_Cabecera] PRIMARY KEY ([Fecha])
+)
+GO
+
 CREATE TABLE [dbo].[Fabricaciones_Lineas] (
     [Fecha] datetime NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -4571,6 +4682,14 @@ CREATE TABLE [dbo].[FacturasVenta_Vto] (
 )
 GO
 
+CREATE TABLE [dbo].[Familias] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Familia_ZensalixAlimentacio] decimal(6, 0) NULL,
+    CONSTRAINT [PK_Familias] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[FormasDePago] (
     [Codigo] decimal(2, 0) NOT NULL,
     [Descripcion] varchar(40) NULL,
@@ -4927,6 +5046,16 @@ CREATE TABLE [dbo].[Informes_Automaticos] (
 )
 GO
 
+CREATE TABLE [dbo].[Iva] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Iva] decimal(5, 2) NULL,
+    [Recargo] decimal(5, 2) NULL,
+    [ExternalId] varchar(255) NULL,
+    [ExencionIVA] decimal(2, 0) NULL,
+    CONSTRAINT [PK_Iva] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Jalsavelnda_Mensajes] (
     [Codigo_Terminal] int NOT NULL,
     [Tipo] int NOT NULL,
@@ -5060,6 +5189,12 @@ CREATE TABLE [dbo].[Lotes_Perfiles] (
 )
 GO
 
+CREATE TABLE [dbo].[Lotes_Traspasos_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    CONSTRAINT [PK_Lotes_Traspasos_Cabecera] PRIMARY KEY ([Fecha])
+)
+GO
+
 CREATE TABLE [dbo].[Lotes_Traspasos_Lineas] (
     [Fecha] datetime NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -5071,6 +5206,15 @@ CREATE TABLE [dbo].[Lotes_Traspasos_Lineas] (
     [Fecha_Trasp_Comunicaciones] datetime NULL,
     [Uds_Lote_Trazabilidad] decimal(14, 5) NULL,
     CONSTRAINT [PK_Lotes_Traspasos_Lineas] PRIMARY KEY ([Fecha], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[MaxiPantalla_Cabecera] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Ancho] decimal(3, 0) NULL,
+    [Tipo_Visualizacion] decimal(1, 0) NULL,
+    CONSTRAINT [PK_MaxiPantalla_Cabecera] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -5209,6 +5353,13 @@ CREATE TABLE [dbo].[Monedas] (
     [Unidad_Multiplicar17] decimal(6, 2) NULL,
     [Unidad_Multiplicar18] decimal(6, 2) NULL,
     CONSTRAINT [PK_Monedas] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[MotivosDeTraspaso] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_MotivosDeTraspaso] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -5946,6 +6097,41 @@ CREATE TABLE [dbo].[Perfil_Listados_Lineas] (
 )
 GO
 
+CREATE TABLE [dbo].[Perfil_Suplementos_Cabecera] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Descripcion_SyleNex] varchar(255) NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Cabecera] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_Suplementos_Idiomas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Codigo_Idioma] decimal(3, 0) NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Idiomas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Perfil_Suplementos_Lineas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Cod_Articulo] decimal(13, 0) NULL,
+    [Suplemento_Incluido] bit NULL,
+    [SumarPrecioAlAnyadir] bit NULL,
+    [RestarPrecioAlQuitar] bit NULL,
+    CONSTRAINT [PK_Perfil_Suplementos_Lineas] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Perfiles_Terminal] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Perfiles_Terminal] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[PerfilesDesgloseComentarios] (
     [Perfil] decimal(3, 0) NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -6297,6 +6483,14 @@ CREATE TABLE [dbo].[PlantillaTAC] (
     [Traspasos] bit NULL,
     [AcumularNoEnviados] bit NULL,
     CONSTRAINT [PK_PlantillaTAC] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Poblaciones] (
+    [Codigo] varchar(10) NOT NULL,
+    [Poblacion] varchar(255) NULL,
+    [Provincia] varchar(255) NULL,
+    CONSTRAINT [PK_Poblaciones] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -6947,6 +7141,44 @@ CREATE TABLE [dbo].[Repartidores] (
 )
 GO
 
+CREATE TABLE [dbo].[Representantes] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Nombre] varchar(255) NULL,
+    [Direccion] varchar(255) NULL,
+    [Poblacion] varchar(255) NULL,
+    [Codigo_Postal] varchar(255) NULL,
+    [Telefono1] varchar(255) NULL,
+    [Telefono2] varchar(255) NULL,
+    [Nif] varchar(255) NULL,
+    [Comision] decimal(18, 2) NULL,
+    [Retencion] decimal(18, 2) NULL,
+    [Observaciones] varchar(255) NULL,
+    CONSTRAINT [PK_Representantes] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Representantes_Comision_Articulos] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Articulo] decimal(18, 2) NULL,
+    [Tarifa] decimal(18, 2) NULL,
+    [Porcen_Comision] decimal(18, 2) NULL,
+    [Codigo_Cliente] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Representantes_Comision_Articulos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Representantes_Comision_Familias] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Linea] decimal(5, 0) NOT NULL,
+    [Familia] decimal(18, 2) NULL,
+    [Tarifa] decimal(18, 2) NULL,
+    [Porcen_Comision] decimal(18, 2) NULL,
+    [Codigo_Cliente] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Representantes_Comision_Familias] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[ReservaArticulos_Cabecera] (
     [Numero] decimal(6, 0) NOT NULL,
     [Fecha] datetime NULL,
@@ -7027,6 +7259,16 @@ CREATE TABLE [dbo].[Reservas_Rapidas] (
     [Salon] decimal(2, 0) NULL,
     [Observaciones] varchar(255) NULL,
     CONSTRAINT [PK_Reservas_Rapidas] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[ResumenVentas_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Actualizado_Todo] bit NULL,
+    [Fecha_Ultima_Actualizacion] datetime NULL,
+    [Fecha_Ultima_Desactualizacion] datetime NULL,
+    CONSTRAINT [PK_ResumenVentas_Cabecera] PRIMARY KEY ([Fecha], [Terminal])
 )
 GO
 
@@ -7332,6 +7574,15 @@ CREATE TABLE [dbo].[SII_Config] (
 )
 GO
 
+CREATE TABLE [dbo].[Sonido_Articulo_Inexistente] (
+    [Terminal] decimal(5, 0) NOT NULL,
+    [Repeticiones] decimal(3, 0) NULL,
+    [Intervalo] decimal(5, 0) NULL,
+    [Ejecutar_EnConfirmacionDePrecios] bit NULL,
+    CONSTRAINT [PK_Sonido_Articulo_Inexistente] PRIMARY KEY ([Terminal])
+)
+GO
+
 CREATE TABLE [dbo].[Stock_Utilidades] (
     [Articulo] varchar(255) NOT NULL,
     [Inventario] decimal(14, 5) NULL,
@@ -7350,6 +7601,12 @@ CREATE TABLE [dbo].[Stock_Utilidades] (
     [UG] decimal(14, 5) NULL,
     [Diferencia] decimal(14, 5) NULL,
     CONSTRAINT [PK_Stock_Utilidades] PRIMARY KEY ([Articulo])
+)
+GO
+
+CREATE TABLE [dbo].[StockInicial_Cabecera] (
+    [Almacen] decimal(6, 0) NOT NULL,
+    CONSTRAINT [PK_StockInicial_Cabecera] PRIMARY KEY ([Almacen])
 )
 GO
 
@@ -7378,6 +7635,22 @@ CREATE TABLE [dbo].[StockInicial_Sublineas_TyC] (
     [D3] decimal(5, 0) NOT NULL,
     [Uds] decimal(14, 5) NULL,
     CONSTRAINT [PK_StockInicial_Sublineas_TyC] PRIMARY KEY ([Almacen], [Cod_Articulo], [D1], [D2], [D3], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[StockLotes_Lineas] (
+    [Articulo] decimal(13, 0) NOT NULL,
+    [Lote] varchar(255) NOT NULL,
+    [Almacen] decimal(6, 0) NOT NULL,
+    [UdsStock] decimal(14, 5) NULL,
+    CONSTRAINT [PK_StockLotes_Lineas] PRIMARY KEY ([Almacen], [Articulo], [Lote])
+)
+GO
+
+CREATE TABLE [dbo].[SubFamilias] (
+    [Codigo] decimal(6, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_SubFamilias] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -7501,6 +7774,14 @@ CREATE TABLE [dbo].[SubLineasAlbaran] (
     [Weblink] bit NULL,
     [Codigo_Iva] decimal(18, 2) NULL,
     CONSTRAINT [PK_SubLineasAlbaran] PRIMARY KEY ([Serie], [Numero], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Tarifas] (
+    [Codigo] decimal(3, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Observaciones] varchar(255) NULL,
+    CONSTRAINT [PK_Tarifas] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -8562,6 +8843,12 @@ CREATE TABLE [dbo].[Transferencias_Lineas_SEPA] (
 )
 GO
 
+CREATE TABLE [dbo].[TraspasoAlmacenes_Cabecera] (
+    [Fecha] datetime NOT NULL,
+    CONSTRAINT [PK_TraspasoAlmacenes_Cabecera] PRIMARY KEY ([Fecha])
+)
+GO
+
 CREATE TABLE [dbo].[TraspasoAlmacenes_Lineas] (
     [Fecha] datetime NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
@@ -8679,6 +8966,15 @@ CREATE TABLE [dbo].[Vales] (
     [Codigo_Empleado] decimal(6, 0) NULL,
     [Codigo_Turno] decimal(1, 0) NULL,
     CONSTRAINT [PK_Vales] PRIMARY KEY ([Numero], [Terminal])
+)
+GO
+
+CREATE TABLE [dbo].[Ventas_Movimientos_Stock] (
+    [Fecha] datetime NOT NULL,
+    [Almacen] decimal(6, 0) NOT NULL,
+    [Articulo] decimal(13, 0) NOT NULL,
+    [Uds] decimal(14, 5) NULL,
+    CONSTRAINT [PK_Ventas_Movimientos_Stock] PRIMARY KEY ([Almacen], [Articulo], [Fecha])
 )
 GO
 
@@ -9826,15 +10122,6 @@ CREATE TABLE [dbo].[DepartamentosAsociados] (
 )
 GO
 
-CREATE TABLE [dbo].[MaxiPantalla_Cabecera] (
-    [Codigo] decimal(10, 0) NOT NULL,
-    [Descripcion] varchar(255) NULL,
-    [Ancho] decimal(18, 5) NULL,
-    [Tipo_Visualizacion] decimal(18, 5) NULL,
-    CONSTRAINT [PK_MaxiPantalla_Cabecera] PRIMARY KEY ([Codigo])
-)
-GO
-
 CREATE TABLE [dbo].[Perfil_FastFood_Cabecera] (
     [Codigo] decimal(10, 0) NOT NULL,
     [Descripcion] varchar(255) NULL,
@@ -9886,16 +10173,6 @@ CREATE TABLE [dbo].[PreciosProgramados_Cabecera] (
     [Fecha] datetime NULL,
     [Descripcion] varchar(255) NULL,
     CONSTRAINT [PK_PreciosProgramados_Cabecera] PRIMARY KEY ([Codigo])
-)
-GO
-
-CREATE TABLE [dbo].[Fabricacion_Lineas] (
-    [Codigo] decimal(10, 0) NOT NULL,
-    [Linea] decimal(10, 0) NOT NULL,
-    [Cod_Articulo] decimal(18, 5) NULL,
-    [Descripcion] varchar(255) NULL,
-    [Uds] decimal(18, 5) NULL,
-    CONSTRAINT [PK_Fabricacion_Lineas] PRIMARY KEY ([Codigo], [Linea])
 )
 GO
 
@@ -9973,4 +10250,36 @@ CREATE TABLE [dbo].[Webhook_Parametros] (
     [Valor] varchar(1024) NULL,
     CONSTRAINT [PK_Webhook_Parametros] PRIMARY KEY ([Codigo], [Linea_Webhook], [Linea_Evento], [Linea])
 )
+CREATE TABLE [dbo].[Zonas] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Tipo_Oferta] decimal(1, 0) NULL,
+    [Tipo_Precio_Oferta] decimal(1, 0) NULL,
+    [Dto_Oferta] decimal(18, 2) NULL,
+    CONSTRAINT [PK_Zonas] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Zonas_Facturacion] (
+    [Codigo] decimal(5, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Zonas_Facturacion] PRIMARY KEY ([Codigo])
+)
+GO
+
+
+-- Size and colour stock per warehouse with the article's limits, family, department and barcode,
+-- read by the TyC replenishment listing (StockSummaryBuilder.BuildReplenishmentTable).
+CREATE VIEW [dbo].[VistaReposicionTyC] AS
+SELECT Articulos_TyC_Stock.Almacen, Articulos_TyC_Stock.Articulo, Articulos.Descripcion,
+    Articulos_TyC_Stock.D1, Articulos_TyC_Stock.D2, Articulos_TyC_Stock.D3,
+    Articulos_TyC.CodigoAlternativo AS Expr1, CAST(Articulos_TyC.CodigoAlternativoBDP AS varchar(255)) AS Expr2,
+    Articulos.Descripcion AS Expr3, Articulos_TyC_Stock.SA, Articulos_TyC_Stock.Stock_Minimo,
+    Articulos_TyC_Stock.Stock_Maximo, Articulos.Proveedor_Por_Defecto, Articulos.CodFamilia,
+    Articulos.Cod_Depto_Venta, Articulos.Articulo_TyC, Articulos.Articulo_Inactivo
+FROM Articulos_TyC_Stock
+    INNER JOIN Articulos ON Articulos.Codigo = Articulos_TyC_Stock.Articulo
+    LEFT OUTER JOIN Articulos_TyC ON Articulos_TyC.Articulo = Articulos_TyC_Stock.Articulo
+        AND Articulos_TyC.D1 = Articulos_TyC_Stock.D1 AND Articulos_TyC.D2 = Articulos_TyC_Stock.D2
+        AND Articulos_TyC.D3 = Articulos_TyC_Stock.D3
 GO

@@ -54,11 +54,11 @@ Partial Public Class ArticleImporter2
         Dim supplierAdapter As New CapaUtil.zTableAdapter
 
         Dim warehouses As New CapaDatos_Stocks.DsAlmacenes.AlmacenesDataTable ' Almacenes del sistema
-        Dim ivas As New VatDataSet.IvaDataTable ' Ivas del sistema
+        Dim ivas As New CapaDatos.DsIva.IvaDataTable ' Ivas del sistema
         Dim suppliers As New CapaDatos_Stocks.DsProveedores.ProveedoresDataTable ' Proveedores
 
         Dim lastIvaCode As Decimal
-        Dim ivaRow As VatDataSet.IvaRow
+        Dim ivaRow As CapaDatos.DsIva.IvaRow
         Dim ivaMaint As New TaxCalculator
         Dim warehouseMaint As New WarehouseLookup
         Dim warehouseRow As CapaDatos_Stocks.DsAlmacenes.AlmacenesRow
@@ -346,7 +346,7 @@ Partial Public Class ArticleImporter2
                             If createWarehouse = True Then
                                 ' Crear almacen
                                 warehouseMaint.Nuevo(parsedValue)
-                                warehouseMaint.Registro.Descripcion = String.Format(Traducs.Traducs.Traduc(7728), parsedValue.ToString)
+                                warehouseMaint.Cabecera.Descripcion = String.Format(Traducs.Traducs.Traduc(7728), parsedValue.ToString)
                                 warehouseMaint.RellenaNulosCabecera()
                                 If warehouseMaint.Grabar(False, True, True, True) = True Then
                                     warehouseRow = warehouses.NewAlmacenesRow
@@ -535,7 +535,7 @@ Partial Public Class ArticleImporter2
                                 ' Crear IVA
                                 lastIvaCode = lastIvaCode + 1
                                 ivaMaint.Nuevo(lastIvaCode)
-                                ivaMaint.Registro.Iva = ivaPercent
+                                ivaMaint.Cabecera.Iva = ivaPercent
                                 ivaMaint.RellenaNulosCabecera()
                                 If ivaMaint.Grabar(False, True, True, True) Then
                                     ivaRow = ivas.NewIvaRow
@@ -566,7 +566,7 @@ Partial Public Class ArticleImporter2
                             If createWarehouse = True Then
                                 ' Crear almacen
                                 warehouseMaint.Nuevo(warehouseCode)
-                                warehouseMaint.Registro.Descripcion = String.Format(Traducs.Traducs.Traduc(7728), warehouseCode.ToString)
+                                warehouseMaint.Cabecera.Descripcion = String.Format(Traducs.Traducs.Traduc(7728), warehouseCode.ToString)
                                 warehouseMaint.RellenaNulosCabecera()
                                 If warehouseMaint.Grabar(False, True, True, True) = True Then
                                     warehouseRow = warehouses.NewAlmacenesRow
@@ -760,7 +760,7 @@ Partial Public Class ArticleImporter2
                             If article.Leer(lineRow.Cod_Articulo) = False Then
                                 priceDifferences = priceDifferences & String.Format(Traducs.Traducs.Traduc(14869) & vbCrLf, lineRow.Serie_Albaran, lineRow.Codigo, lineRow.Linea, lineRow.Cod_Articulo)
                             Else
-                                currentUpc = article.Datos.UPC
+                                currentUpc = article.Article.UPC
 
                                 ' Net cost is the price less the discount percentage: a price of
                                 ' 10 with a 15 discount gives 8.5. It goes through the same price
@@ -818,20 +818,20 @@ Partial Public Class ArticleImporter2
                                                 If article.Leer(articleCode) = True Then
                                                     ' An article is touched only when its first sale
                                                     ' price differs from the file.
-                                                    If article.Datos.PVP1 <> newPvp Then
+                                                    If article.Article.PVP1 <> newPvp Then
                                                         ' Existe diferencia, actualización
                                                         If updateType = 3 Then
                                                             ' Buscar permiso de actualización
                                                             If askConfirmation = True Then
                                                                 ' The dialog defaults to No, so pressing Enter keeps
                                                                 ' the current price.
-                                                                confirmAnswer = zInterCU.MessageBoxRENVEREL(String.Format(Traducs.Traducs.Traduc(7786), articleCode, article.Datos.Descripcion, article.Datos.PVP1, newPvp) & Traducs.Traducs.Traduc(7787), Traducs.Traducs.Traduc(7789), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False)
+                                                                confirmAnswer = zInterCU.MessageBoxRENVEREL(String.Format(Traducs.Traducs.Traduc(7786), articleCode, article.Article.Descripcion, article.Article.PVP1, newPvp) & Traducs.Traducs.Traduc(7787), Traducs.Traducs.Traduc(7789), MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2, zMsgBox.EstiloBasico.Medio, 0, False)
                                                             Else
                                                                 confirmAnswer = DialogResult.Yes
                                                             End If
                                                         End If
                                                         If confirmAnswer = DialogResult.Yes Then
-                                                            article.Datos.PVP1 = newPvp
+                                                            article.Article.PVP1 = newPvp
                                                             If useUdSup = True Then
                                                                 ' Margins are recalculated only when the higher-unit
                                                                 ' option is set.
@@ -843,19 +843,19 @@ Partial Public Class ArticleImporter2
                                                                 lineIndex = System.Convert.ToInt32(lineRow.Linea)
                                                                 ReDim Preserve priceRecords(lineIndex)
                                                                 priceRecords(lineIndex) = New PriceUpdater2.PriceRecord
-                                                                priceRecords(lineIndex).CodArticulo = articleCode
-                                                                priceRecords(lineIndex).PVP1 = newPvp
-                                                                priceRecords(lineIndex).PVP2 = article.Datos.PVP2
-                                                                priceRecords(lineIndex).PVP3 = article.Datos.PVP3
-                                                                priceRecords(lineIndex).PVP4 = article.Datos.PVP4
-                                                                priceRecords(lineIndex).PVP5 = article.Datos.PVP5
+                                                                priceRecords(lineIndex).wC_Articulo = articleCode
+                                                                priceRecords(lineIndex).wNuevoPVP_1 = newPvp
+                                                                priceRecords(lineIndex).wNuevoPVP_2 = article.Article.PVP2
+                                                                priceRecords(lineIndex).wNuevoPVP_3 = article.Article.PVP3
+                                                                priceRecords(lineIndex).wNuevoPVP_4 = article.Article.PVP4
+                                                                priceRecords(lineIndex).wNuevoPVP_5 = article.Article.PVP5
                                                             End If
                                                         End If
                                                     End If
                                                 End If
                                             Next lineRow
                                             If updatePrices = True Then
-                                                albaran.SavePriceRecords(priceRecords, Nothing, Nothing)
+                                                albaran.ProcesarPreciosModificados(priceRecords, Nothing, Nothing)
                                             End If
                                         Case 4
                                             ' Type 4 passes the update, confirmation and unit

@@ -34,7 +34,7 @@ Public Class ArticleOrderMapper
             ' A zero code means no associated maxiscreen, so the description stays empty and no
             ' lookup is made.
             If .Codigo_Maxipantalla_Asoc_Combinado <> 0 Then
-                Descripcion_Maxipantalla_Asociada = MaxiPantallas.Obtener_Descripcion_Maxipantalla(.Codigo_Maxipantalla_Asoc_Combinado, False)
+                Descripcion_Maxipantalla_Asociada = MaxiPantallas.ObtenerDescripcion(.Codigo_Maxipantalla_Asoc_Combinado, False)
             End If
             ' The percentage is looked up from Codigo_IVA_Venta, the same code sent as TAVCode
             ' below, so TAVCode and TAVPer always describe the same rate.
@@ -869,21 +869,21 @@ Public Class ArticleOrderMapper
             .Proportion2PluDiscount = drPlu.Proportion2PluDiscount
             ' A description is looked up for each proportion PLU, inactive proportions included,
             ' which means eight lookups per article.
-            .Proportion2PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion2PluDiscount)
+            .Proportion2PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion2PluDiscount)
             .Proportion3PluDiscount = drPlu.Proportion3PluDiscount
-            .Proportion3PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion3PluDiscount)
+            .Proportion3PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion3PluDiscount)
             .Proportion4PluDiscount = drPlu.Proportion4PluDiscount
-            .Proportion4PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion4PluDiscount)
+            .Proportion4PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion4PluDiscount)
             .Proportion5PluDiscount = drPlu.Proportion5PluDiscount
-            .Proportion5PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion5PluDiscount)
+            .Proportion5PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion5PluDiscount)
             .Proportion6PluDiscount = drPlu.Proportion6PluDiscount
-            .Proportion6PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion6PluDiscount)
+            .Proportion6PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion6PluDiscount)
             .Proportion7PluDiscount = drPlu.Proportion7PluDiscount
-            .Proportion7PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion7PluDiscount)
+            .Proportion7PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion7PluDiscount)
             .Proportion8PluDiscount = drPlu.Proportion8PluDiscount
-            .Proportion8PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion8PluDiscount)
+            .Proportion8PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion8PluDiscount)
             .Proportion9PluDiscount = drPlu.Proportion9PluDiscount
-            .Proportion9PluDiscountDescription = ArticuloMantenimiento.GetPLUDescription(drPlu.Proportion9PluDiscount)
+            .Proportion9PluDiscountDescription = ArticuloMantenimiento.ObtenerDescripcionPLU(drPlu.Proportion9PluDiscount)
 
             .ApplyDiscountsInProp = drPlu.ApplyDiscountsInProp
 

@@ -1,6 +1,13 @@
 Partial Public Class GalnetorImporter
 
     ''' <summary>
+    ''' Amount of a digits-only field with two implied decimals: "12345" is 123.45.
+    ''' </summary>
+    Private Shared Function PrecioDesdeDigitos(ByVal pDigitos As String) As Decimal
+        Return CapaUtil.zDecimales.CDecRenverel(pDigitos, 0) / 100
+    End Function
+
+    ''' <summary>
     ''' Receives a progress message. It is raised once per record, just before that record is saved.
     ''' </summary>
     Public Delegate Sub MessageHandler(ByVal mensaje As String)
@@ -37,10 +44,10 @@ Partial Public Class GalnetorImporter
 
             Dim a As New CapaUtil.zTableAdapter
             Dim ta As New CapaUtil.zTableAdapter
-            Dim RowIva As CapaDatos.VatDataSet.IvaRow
+            Dim RowIva As CapaDatos.DsIva.IvaRow
             Dim tiva As New CapaUtil.zTableAdapter
-            Dim dtiva As CapaDatos.VatDataSet.IvaDataTable = New CapaDatos.VatDataSet.IvaDataTable
-            Dim dt As CapaDatos.VatDataSet.IvaDataTable = New CapaDatos.VatDataSet.IvaDataTable
+            Dim dtiva As CapaDatos.DsIva.IvaDataTable = New CapaDatos.DsIva.IvaDataTable
+            Dim dt As CapaDatos.DsIva.IvaDataTable = New CapaDatos.DsIva.IvaDataTable
             Dim sqlIva As String
 
             Dim NomFichero As String = FicheroArticulos
@@ -107,7 +114,7 @@ Partial Public Class GalnetorImporter
             ' lookup repeats for each of the five letters used in the Select Case below.
             sqlIva = "Iva='" & IvaN & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -123,7 +130,7 @@ Partial Public Class GalnetorImporter
 
             sqlIva = "Iva='" & IvaR & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -139,7 +146,7 @@ Partial Public Class GalnetorImporter
 
             sqlIva = "Iva='" & IvaL & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -155,7 +162,7 @@ Partial Public Class GalnetorImporter
 
             sqlIva = "Iva='" & IvaE & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -171,7 +178,7 @@ Partial Public Class GalnetorImporter
 
             sqlIva = "Iva='" & IvaSS & "'"
             RowIva = Nothing
-            For Each DrIva As CapaDatos.VatDataSet.IvaRow In dtiva.Select(sqlIva)
+            For Each DrIva As CapaDatos.DsIva.IvaRow In dtiva.Select(sqlIva)
                 RowIva = DrIva
                 Exit For
             Next
@@ -304,7 +311,7 @@ Partial Public Class GalnetorImporter
                     End If
                     Continue For
                 Else
-                    Coste = _EANabc(ValorCampo(8))
+                    Coste = PrecioDesdeDigitos(ValorCampo(8))
                 End If
 
                 If Not CapaUtil.zRutinas.IsNumericoPuro(ValorCampo(10)) Then
@@ -313,7 +320,7 @@ Partial Public Class GalnetorImporter
                     End If
                     Continue For
                 Else
-                    Precio = _EANabc(ValorCampo(10))
+                    Precio = PrecioDesdeDigitos(ValorCampo(10))
                 End If
 
                 ' Raised before the save, so a handler also sees codes whose save later fails.
@@ -328,39 +335,39 @@ Partial Public Class GalnetorImporter
                     If SobreArticulos Then
 
                         ' Today's date with the time set to midnight.
-                        c.oArticulos.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                        c.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
 
                         ' In a single-line If, every statement after Then depends on the
                         ' condition, so both flags here are set only when the price differs from
                         ' PVP1. Each tier is compared before the assignments below overwrite PVP1
                         ' to PVP5; moving these checks after them would leave every flag unset.
-                        If Precio <> c.oArticulos.PVP1 Then c.oArticulos.ArticuloModificado = True : c.oArticulos.Es_Modificado_Etiquetas = True
-                        If Precio <> c.oArticulos.PVP1 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                        If Precio <> c.oArticulos.PVP2 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                        If Precio <> c.oArticulos.PVP3 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                        If Precio <> c.oArticulos.PVP4 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                        If Precio <> c.oArticulos.PVP5 Then c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                        If Precio <> c.Article.PVP1 Then c.Article.ArticuloModificado = True : c.Article.Es_Modificado_Etiquetas = True
+                        If Precio <> c.Article.PVP1 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                        If Precio <> c.Article.PVP2 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                        If Precio <> c.Article.PVP3 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                        If Precio <> c.Article.PVP4 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                        If Precio <> c.Article.PVP5 Then c.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
                         ' On update, the family, subfamily and department are always replaced by
                         ' the configured defaults, whatever the article had before.
-                        c.oArticulos.CodFamilia = ArtFamilia
-                        c.oArticulos.CodSubfamilia = ArtSubfamilia
-                        c.oArticulos.Cod_Depto_Venta = ArtDepartamento
-                        c.oArticulos.Descripcion = Descripcion
-                        c.oArticulos.Cod_IVA_Compra = Codigo_IVA_Venta
-                        c.oArticulos.Codigo_IVA_Venta = Codigo_IVA_Venta
-                        c.oArticulos.UPC = Coste
-                        c.oArticulos.PVP1 = Precio
-                        c.oArticulos.PVP2 = Precio
-                        c.oArticulos.PVP3 = Precio
-                        c.oArticulos.PVP4 = Precio
-                        c.oArticulos.PVP5 = Precio
-                        c.oArticulos.Es_Inventariable = True
-                        c.oArticulos.Es_Vendible = True
-                        c.oArticulos.Es_Articulo_Vendible_TPV = True
-                        c.oArticulos.Emitir_Etiqueta = True
-                        c.oArticulos.Descripcion_Ticket = Descripcion
-                        c.oArticulos.Descripcion_Display = Descripcion
+                        c.Article.CodFamilia = ArtFamilia
+                        c.Article.CodSubfamilia = ArtSubfamilia
+                        c.Article.Cod_Depto_Venta = ArtDepartamento
+                        c.Article.Descripcion = Descripcion
+                        c.Article.Cod_IVA_Compra = Codigo_IVA_Venta
+                        c.Article.Codigo_IVA_Venta = Codigo_IVA_Venta
+                        c.Article.UPC = Coste
+                        c.Article.PVP1 = Precio
+                        c.Article.PVP2 = Precio
+                        c.Article.PVP3 = Precio
+                        c.Article.PVP4 = Precio
+                        c.Article.PVP5 = Precio
+                        c.Article.Es_Inventariable = True
+                        c.Article.Es_Vendible = True
+                        c.Article.Es_Articulo_Vendible_TPV = True
+                        c.Article.Emitir_Etiqueta = True
+                        c.Article.Descripcion_Ticket = Descripcion
+                        c.Article.Descripcion_Display = Descripcion
                         c.RellenaNulosCabecera()
 
                         ' Cost is also written to the first row of Lin(3), so that table must
@@ -392,34 +399,34 @@ Partial Public Class GalnetorImporter
 
                     'El artículo no existe. Lo creamos
                     c.Nuevo(Codigo)
-                    c.oArticulos.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
+                    c.Article.FechaUltimaModificacion = New Date(Date.Today.Year, Date.Today.Month, Date.Today.Day, 0, 0, 0)
 
                     ' A new article gets every label flag set, with no price comparison.
-                    c.oArticulos.ArticuloModificado = True : c.oArticulos.Es_Modificado_Etiquetas = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_1 = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_2 = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_3 = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_4 = True
-                    c.oArticulos.Es_Modificado_Etiquetas_PrecioDto_5 = True
+                    c.Article.ArticuloModificado = True : c.Article.Es_Modificado_Etiquetas = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_1 = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_2 = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_3 = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_4 = True
+                    c.Article.Es_Modificado_Etiquetas_PrecioDto_5 = True
 
-                    c.oArticulos.CodFamilia = ArtFamilia
-                    c.oArticulos.CodSubfamilia = ArtSubfamilia
-                    c.oArticulos.Cod_Depto_Venta = ArtDepartamento
-                    c.oArticulos.Descripcion = Descripcion
-                    c.oArticulos.Cod_IVA_Compra = Codigo_IVA_Venta
-                    c.oArticulos.Codigo_IVA_Venta = Codigo_IVA_Venta
-                    c.oArticulos.UPC = Coste
-                    c.oArticulos.PVP1 = Precio
-                    c.oArticulos.PVP2 = Precio
-                    c.oArticulos.PVP3 = Precio
-                    c.oArticulos.PVP4 = Precio
-                    c.oArticulos.PVP5 = Precio
-                    c.oArticulos.Es_Inventariable = True
-                    c.oArticulos.Es_Vendible = True
-                    c.oArticulos.Es_Articulo_Vendible_TPV = True
-                    c.oArticulos.Emitir_Etiqueta = True
-                    c.oArticulos.Descripcion_Ticket = Descripcion
-                    c.oArticulos.Descripcion_Display = Descripcion
+                    c.Article.CodFamilia = ArtFamilia
+                    c.Article.CodSubfamilia = ArtSubfamilia
+                    c.Article.Cod_Depto_Venta = ArtDepartamento
+                    c.Article.Descripcion = Descripcion
+                    c.Article.Cod_IVA_Compra = Codigo_IVA_Venta
+                    c.Article.Codigo_IVA_Venta = Codigo_IVA_Venta
+                    c.Article.UPC = Coste
+                    c.Article.PVP1 = Precio
+                    c.Article.PVP2 = Precio
+                    c.Article.PVP3 = Precio
+                    c.Article.PVP4 = Precio
+                    c.Article.PVP5 = Precio
+                    c.Article.Es_Inventariable = True
+                    c.Article.Es_Vendible = True
+                    c.Article.Es_Articulo_Vendible_TPV = True
+                    c.Article.Emitir_Etiqueta = True
+                    c.Article.Descripcion_Ticket = Descripcion
+                    c.Article.Descripcion_Display = Descripcion
 
                     c.RellenaNulosCabecera()
                     Dim Validacion As String
@@ -797,14 +804,14 @@ Partial Public Class GalnetorImporter
                 End If
 
 
-                If Not EsFechaValida(ValorCampo(5)) Then
+                If Not ArticleImporter2.EsFechaValida(ValorCampo(5)) Then
                     If Rapport Then
                         Detalle &= String.Format("LA FECHA INICIAL {0} NO ES VÁLIDA >>> {1}", ValorCampo(5), TextoLinea) & Chr(13) + Chr(10)
                     End If
                     Continue For
                 End If
 
-                If Not EsFechaValida(ValorCampo(6)) Then
+                If Not ArticleImporter2.EsFechaValida(ValorCampo(6)) Then
                     If Rapport Then
                         Detalle &= String.Format("LA FECHA FINAL {0} NO ES VÁLIDA >>> {1}", ValorCampo(6), TextoLinea) & Chr(13) + Chr(10)
                     End If
@@ -831,7 +838,7 @@ Partial Public Class GalnetorImporter
                     End If
                     Continue For
                 Else
-                    precio = _EANabc(ValorCampo(8))
+                    precio = PrecioDesdeDigitos(ValorCampo(8))
                 End If
 
                 '''''''''''''''''''''''''''''''''''''''''''''''''
@@ -844,11 +851,11 @@ Partial Public Class GalnetorImporter
                 If c.Leer(CodigoArticulo) Then
 
                     'Si el artículo existe actualizamos la oferta
-                    c.oArticulos.Fecha_Inicial_Oferta = desde
-                    c.oArticulos.Fecha_Final_Oferta = hasta
-                    c.oArticulos.Tipo_Oferta_Activa = 1
-                    c.oArticulos.Oferta1_Precio = precio
-                    c.oArticulos.Oferta1_Dto = 0
+                    c.Article.Fecha_Inicial_Oferta = desde
+                    c.Article.Fecha_Final_Oferta = hasta
+                    c.Article.Tipo_Oferta_Activa = 1
+                    c.Article.Oferta1_Precio = precio
+                    c.Article.Oferta1_Dto = 0
 
                     If c.Grabar(False, True, True, True) = False Then
                         If Rapport Then
@@ -909,8 +916,8 @@ Partial Public Class GalnetorImporter
             Dim ta As New CapaUtil.zTableAdapter
             Dim tp As New CapaUtil.zTableAdapter
             Dim tiva As New CapaUtil.zTableAdapter
-            Dim dtiva As CapaDatos.VatDataSet.IvaDataTable = New CapaDatos.VatDataSet.IvaDataTable
-            Dim Rowiva As CapaDatos.VatDataSet.IvaRow
+            Dim dtiva As CapaDatos.DsIva.IvaDataTable = New CapaDatos.DsIva.IvaDataTable
+            Dim Rowiva As CapaDatos.DsIva.IvaRow
 
             Dim Articulo As String
             Dim CodigoArticulo As Decimal
@@ -1099,13 +1106,13 @@ Partial Public Class GalnetorImporter
                             ' The file date serves as both the note date and the delivery date.
                             ' The supplier and warehouse come from the configured defaults.
                             oAlbAdd.Nuevo(Serie, NumAlbaran)
-                            oAlbAdd.CabRow.Cod_Proveedor = AlbaCProveedor
-                            oAlbAdd.CabRow.Fecha_Albaran = Fecha
-                            oAlbAdd.CabRow.Fecha_Entrega = Fecha
-                            oAlbAdd.CabRow.Cod_Alba_Proveedor = CodAlbaranProveedor
-                            oAlbAdd.CabRow.Cod_Almacen = AlbaCAlmacen
-                            oAlbAdd.CabRow.Tipo_Albaran = 1
-                            oAlbAdd.CabRow.IVA_Exento = False
+                            oAlbAdd.Cabecera.Cod_Proveedor = AlbaCProveedor
+                            oAlbAdd.Cabecera.Fecha_Albaran = Fecha
+                            oAlbAdd.Cabecera.Fecha_Entrega = Fecha
+                            oAlbAdd.Cabecera.Cod_Alba_Proveedor = CodAlbaranProveedor
+                            oAlbAdd.Cabecera.Cod_Almacen = AlbaCAlmacen
+                            oAlbAdd.Cabecera.Tipo_Albaran = 1
+                            oAlbAdd.Cabecera.IVA_Exento = False
 
 
                             oAlbAdd.RellenaNulosCabecera()
@@ -1166,14 +1173,14 @@ Partial Public Class GalnetorImporter
                         End If
 
                         'EL ARTÍCULO ES INVENTARIABLE
-                        If Not oArticulos.oArticulos.Es_Inventariable Then
+                        If Not oArticulos.Article.Es_Inventariable Then
                             If Rapport Then
                                 Detalle &= String.Format("EL ARTÍCULO ESPECIFICADO: {0} NO ES INVENTARIABLE.", CodigoArticulo) & Chr(13) + Chr(10)
                             End If
                             Continue For
                         End If
 
-                        NomArticulo = oArticulos.oArticulos.Descripcion
+                        NomArticulo = oArticulos.Article.Descripcion
 
                         'CANTIDAD CAJAS
                         If Not CapaUtil.zRutinas.IsNumericoPuro(ValorCampo(5)) Then
@@ -1229,14 +1236,14 @@ Partial Public Class GalnetorImporter
                             ValorAux = ValorCampo(9)
                             ' The 8-digit price has two implied decimals. The point is inserted,
                             ' leading zeros are trimmed, a "0" is put back when only the decimals
-                            ' remain, and the point is removed again, so _EANabc always receives
-                            ' digits only. Examples: "00012345" becomes "12345"; "00000050"
+                            ' remain, and the point is removed again, so PrecioDesdeDigitos always
+                            ' receives digits only. Examples: "00012345" becomes "12345"; "00000050"
                             ' becomes "050".
                             ValorAux = ValorAux.Substring(0, 6) & "." & ValorAux.Substring(6, 2)
                             ValorAux = ValorAux.TrimStart("0"c)
                             If ValorAux.Substring(0, 1) = "." Then ValorAux = "0" & ValorAux
                             ValorAux = ValorAux.Replace(".", "")
-                            Precio = _EANabc(ValorAux)
+                            Precio = PrecioDesdeDigitos(ValorAux)
                         End If
 
                         'IVA
@@ -1253,14 +1260,14 @@ Partial Public Class GalnetorImporter
                             ValorAux = ValorAux.TrimStart("0"c)
                             If ValorAux.Substring(0, 1) = "." Then ValorAux = "0" & ValorAux
                             ValorAux = ValorAux.Replace(".", "")
-                            PorIva = _EANabc(ValorAux)
+                            PorIva = PrecioDesdeDigitos(ValorAux)
 
                             ' The rate read from the line must exist in the Iva table. The report
                             ' quotes the raw four-digit field.
                             tiva.Fill(dtiva, "*", "Iva", "Iva=" & CapaUtil.zSQL.Numero(PorIva), "", False, True, "")
 
                             Rowiva = Nothing
-                            For Each Dr1 As CapaDatos.VatDataSet.IvaRow In dtiva.Select
+                            For Each Dr1 As CapaDatos.DsIva.IvaRow In dtiva.Select
                                 Rowiva = Dr1
                                 Exit For
                             Next
@@ -1285,7 +1292,7 @@ Partial Public Class GalnetorImporter
                         ' rate read from the line.
                         NewRow = oAlbAdd.Lin(1).NewRow
                         NewRow.Serie_Albaran = Serie
-                        NewRow.Codigo = oAlbAdd.CabRow.Codigo
+                        NewRow.Codigo = oAlbAdd.Cabecera.Codigo
                         LineaTáctil_Grabar += 1
                         NewRow.Linea = CInt(LineaTáctil_Grabar)
                         NewRow.Cod_Articulo = CodigoArticulo

@@ -92,8 +92,8 @@ Partial Public Class OrderEntry
         Dim ArticuloPerfil_AC As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = Nothing
         Dim Tpv_Articulo_AC As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = Nothing
 
-        ArticuloPerfil = _configuration.rho(PLU, Me.nrb())
-        Tpv_Articulo = _configuration.rhn(PLU)
+        ArticuloPerfil = _configuration.getRowArticuloPerfil(PLU, Me.nrb())
+        Tpv_Articulo = _configuration.ObtenerArticulo(PLU)
 
         ' The main article must exist in the terminal parameters; without it nothing is added and
         ' no combined state has been touched yet.
@@ -106,8 +106,8 @@ Partial Public Class OrderEntry
         ' auxiliary PLU are present. Both must resolve before any combined state is set up below.
         If Not TipoCombinacionPlus = CapaUtil.ModTiposTpv.CombinacionesPlus.Normal AndAlso PLU_Auxiliar_Combinado > 0 Then
 
-            ArticuloPerfil_AC = _configuration.rho(PLU_Auxiliar_Combinado, Me.nrb())
-            Tpv_Articulo_AC = _configuration.rhn(PLU_Auxiliar_Combinado)
+            ArticuloPerfil_AC = _configuration.getRowArticuloPerfil(PLU_Auxiliar_Combinado, Me.nrb())
+            Tpv_Articulo_AC = _configuration.ObtenerArticulo(PLU_Auxiliar_Combinado)
 
             If Tpv_Articulo_AC Is Nothing Then
                 Dim Msg As String = ""
@@ -137,13 +137,13 @@ Partial Public Class OrderEntry
                     Me.IsSplit = True
                     Me.SplitSource = New SalesTotals
 
-                    ' OrElse stops at the first component that fails. Either failure calls puk()
-                    ' with no arguments and clears IsSplit, so a half-built split is not carried
+                    ' OrElse stops at the first component that fails. Either failure calls Clear()
+                    ' and clears IsSplit, so a half-built split is not carried
                     ' on to the pricing.
-                    If Not Me.SplitSource.puk(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
-                    Not Me.SplitSource.puk(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
-                        Me.MessageBoxError(Me.SplitSource.bcuc, False, False)
-                        Me.SplitSource.puk()
+                    If Not Me.SplitSource.AddComponent(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
+                    Not Me.SplitSource.AddComponent(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
+                        Me.MessageBoxError(Me.SplitSource.ErrorMessage, False, False)
+                        Me.SplitSource.Clear()
                         Me.IsSplit = False
                         Exit Sub
                     Else
@@ -159,12 +159,12 @@ Partial Public Class OrderEntry
                     Me._isSplitActive = True
                     Me.MergeSource = New SummaryTotals
 
-                    ' Same pattern as Piezas: on failure pwf() is called without arguments and
+                    ' Same pattern as Piezas: on failure Clear() is called and
                     ' _isSplitActive is cleared before leaving.
-                    If Not Me.MergeSource.pwf(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
-                    Not Me.MergeSource.pwf(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
-                        Me.MessageBoxError(Me.MergeSource.bcvl, False, False)
-                        Me.MergeSource.pwf()
+                    If Not Me.MergeSource.AddComponent(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
+                    Not Me.MergeSource.AddComponent(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
+                        Me.MessageBoxError(Me.MergeSource.ErrorMessage, False, False)
+                        Me.MergeSource.Clear()
                         Me._isSplitActive = False
                         Exit Sub
                     Else
@@ -201,19 +201,19 @@ Partial Public Class OrderEntry
             .TerminalPriceTypeRow = _configuration.TerminalPriceType
             ' A room price type is set only for table orders, using OrderNumber as the room key.
             If .OrderType = CapaUtil.ModTiposTpv.TiposComanda.Mesa Then
-                .RoomPriceTypeRow = _configuration.rmh(CDec(Me.OrderNumber))
+                .RoomPriceTypeRow = _configuration.GetRoomPriceType(CDec(Me.OrderNumber))
             End If
             ' In the combined cases the combined source supplies the main rows and the auxiliary
             ' pair goes in the Aux fields. Temporary price and tax code are set only for a plain
             ' article.
             If Me.IsSplit Then
-                .ProfileArticleRow = Me.SplitSource.bcuh
-                .ArticleRow = Me.SplitSource.bcui
+                .ProfileArticleRow = Me.SplitSource.ProfileRow
+                .ArticleRow = Me.SplitSource.ArticleRow
                 .AuxProfileArticleRow = ArticuloPerfil
                 .AuxArticleRow = Tpv_Articulo
             ElseIf Me.IsCustomerLinked Then
-                .ProfileArticleRow = Me.MergeSource.bcvo
-                .ArticleRow = Me.MergeSource.bcvp
+                .ProfileArticleRow = Me.MergeSource.ProfileRow
+                .ArticleRow = Me.MergeSource.ArticleRow
                 .AuxProfileArticleRow = ArticuloPerfil
                 .AuxArticleRow = Tpv_Articulo
             Else
@@ -325,7 +325,7 @@ Partial Public Class OrderEntry
                 ' Built after the loop, so the order passed in already holds every copied
                 ' fast-food row for this line.
                 With InfoItemPedidoHandy
-                    Dim Cambiar As New OrderTotals(Me.HandyManager, Me.CurrentOrder, Linea, _configuration, Me.nrb(), .Result.rsh, _configuration.TerminalCode, .Result.rsi, .Result.rsj, .Result.rsp, .Result.rsa)
+                    Dim Cambiar As New OrderTotals(Me.HandyManager, Me.CurrentOrder, Linea, _configuration, Me.nrb(), .Result.ArticleId, _configuration.TerminalCode, .Result.ProfileId, .Result.TariffCode, .Result.Flag1, .Result.Price1)
                     Cambiar.qvg()
                 End With
             End If
@@ -373,7 +373,7 @@ Partial Public Class OrderEntry
                         ' Re-priced from the price source chosen by the calculator. Total = units
                         ' × price through FPrecioParaTotal, e.g. 2 × 1.25 = 2.50 before that
                         ' rounding.
-                        Linea_Pack_Dto.Precio = _configuration.rhq(InfoItemPedidoHandy.Result.rsh, Linea_Pack_Dto.PLU, Me.nrb())
+                        Linea_Pack_Dto.Precio = _configuration.rhq(InfoItemPedidoHandy.Result.ArticleId, Linea_Pack_Dto.PLU, Me.nrb())
                         Linea_Pack_Dto.Suplemento = 0
                         Linea_Pack_Dto.Total_Linea = CapaUtil.zDecimales.FPrecioParaTotal(Pack_Linea_Doc.Unidades * Linea_Pack_Dto.Precio)
                     End If

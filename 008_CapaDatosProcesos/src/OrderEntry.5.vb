@@ -88,8 +88,8 @@ Partial Public Class OrderEntry
 			sizeColorPriceRow = Nothing
 		End If
 
-		Dim profileRow As Tpv_ArticulosPerfilRow = _configuration.rho(articleCode, nrb())
-		Dim articleRow As Tpv_ArticulosRow = _configuration.rhn(articleCode)
+		Dim profileRow As Tpv_ArticulosPerfilRow = _configuration.getRowArticuloPerfil(articleCode, nrb())
+		Dim articleRow As Tpv_ArticulosRow = _configuration.ObtenerArticulo(articleCode)
 		If articleRow Is Nothing Then
 			If _configuration.PlaysMissingItemSound Then
 				Dim repeatHandler As ConfirmationRepeatHandler = Me._confirmationRepeat
@@ -106,7 +106,7 @@ Partial Public Class OrderEntry
 		Dim tariffRow As Articulos_TarifasFacturRow = Nothing
 		Dim agreedPriceRow As Clientes_PreciosPactadosArticulosRow = Nothing
 		If bsk.abnm() AndAlso Me.ArticleSelection.IsEnabled Then
-			tariffRow = ArticuloMantenimiento.yhr(articleCode, Me.ArticleSelection.PendingAmount)
+			tariffRow = ArticuloMantenimiento.ObtenerTarifaFacturacion(articleCode, Me.ArticleSelection.PendingAmount)
 			agreedPriceRow = Me.ArticleSelection.__ne29486ee54f2209a0bab6d82(articleCode, _sessionDate)
 		End If
 
@@ -306,8 +306,8 @@ Partial Public Class OrderEntry
 								Dim linePrice As Decimal
 								Dim lineDiscount As Decimal
 								If calculator IsNot Nothing Then
-									linePrice = calculator.Result.rsk
-									lineDiscount = calculator.Result.rsf
+									linePrice = calculator.Result.RoundedPrice1
+									lineDiscount = calculator.Result.Price4
 								Else
 									useContext = True
 									linePrice = lineContext._discountDetails.qsj
@@ -342,9 +342,9 @@ Partial Public Class OrderEntry
 									If Not _configuration.TerminalSettings.Con_Dto_Linea AndAlso lineDiscount <> Decimal.Zero Then
 										Dim message As String
 										If (Not useContext) Then
-											If calculator.Result.rst = True Then
+											If calculator.Result.IsExempt = True Then
 												message = Traducs.Traducs.Traduc(9141)
-											ElseIf calculator.Result.rsr Then
+											ElseIf calculator.Result.IsActive Then
 												message = Traducs.Traducs.Traduc(9142)
 											Else
 												message = Traducs.Traducs.Traduc(17364)

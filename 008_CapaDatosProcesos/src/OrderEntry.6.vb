@@ -364,27 +364,27 @@ Partial Public Class OrderEntry
     ' of 1.60 give 2.00. Because this is an ElseIf, the split branch wins when IsCustomerLinked is
     ' also true.
     If IsSplit Then
-      plu = SplitSource.bcuf
-      auxComboPlu = SplitSource.bcug
-      baseDescription = zRutinas.Left(SplitSource.bcur, 15, False)
-      auxDescription = zRutinas.Left(SplitSource.bcus, 15, False)
-      description = zRutinas.Left(SplitSource.bcup, 40, False)
-      ticketDescription = zRutinas.Left(SplitSource.bcuq, 40, False)
+      plu = SplitSource.Plu
+      auxComboPlu = SplitSource.AuxPlu
+      baseDescription = zRutinas.Left(SplitSource.BaseDescription, 15, False)
+      auxDescription = zRutinas.Left(SplitSource.AuxDescription, 15, False)
+      description = zRutinas.Left(SplitSource.CombinedDescription, 40, False)
+      ticketDescription = zRutinas.Left(SplitSource.TicketDescription, 40, False)
       kitchenDescription = ticketDescription
       displayDescription = ticketDescription
       proportionPlu = plu
-      department = SplitSource.bcul
-      mainDepartment = SplitSource.bcum
+      department = SplitSource.Department
+      mainDepartment = SplitSource.MainDepartment
       auxComboDepartment = SplitSource.NetTotal
       auxComboMainDepartment = SplitSource.GrossTotal
-      Dim splitTax As KeyValuePair(Of Decimal, Decimal) = SplitSource.bcvg
+      Dim splitTax As KeyValuePair(Of Decimal, Decimal) = SplitSource.Tax
       taxCode = splitTax.Key
       taxRate = splitTax.Value
       printLevel = SplitSource.CashTotal
       groupingType = SplitSource.CardTotal
-      auxPrinters = SplitSource.bcut
-      baseComboTheoreticalPrice = priceCalculator.Result.rsc
-      auxComboTheoreticalPrice = priceCalculator.Result.rsd
+      auxPrinters = SplitSource.AuxPrinters
+      baseComboTheoreticalPrice = priceCalculator.Result.Discount1
+      auxComboTheoreticalPrice = priceCalculator.Result.Discount2
       baseComboAverageCost = zDecimales.FPrecioAlmacen(SplitSource.VoucherTotal)
       auxComboAverageCost = zDecimales.FPrecioAlmacen(SplitSource.TaxTotal)
       averageCost = zDecimales.FPrecioAlmacen((baseComboAverageCost + auxComboAverageCost) / 2D)
@@ -392,7 +392,7 @@ Partial Public Class OrderEntry
       auxComboLastCost = zDecimales.FPrecioAlmacen(SplitSource.TipTotal)
       lastCost = zDecimales.FPrecioAlmacen((baseComboLastCost + auxComboLastCost) / 2D)
 
-      If SplitSource.bcva Then
+      If SplitSource.HasPoints Then
         extraPoints = SplitSource.ChangeTotal
         pointsPerAmount = SplitSource.RefundTotal
         giftPointsPerPoints = SplitSource.RoundingTotal
@@ -402,34 +402,34 @@ Partial Public Class OrderEntry
         giftPointsPerPoints = 0D
       End If
 
-      If SplitSource.bcve Then
+      If SplitSource.IsGift Then
         giftPointsRequired = SplitSource.BalanceDue
       Else
         giftPointsRequired = 0D
       End If
 
     ElseIf IsCustomerLinked Then
-      plu = MergeSource.bcvm
-      secondHalfPlu = MergeSource.bcvn
-      baseDescription = zRutinas.Left(MergeSource.bcvz, 15, False)
-      auxDescription = zRutinas.Left(MergeSource.bcwa, 15, False)
-      description = zRutinas.Left(MergeSource.bcvy, 40, False)
+      plu = MergeSource.Plu
+      secondHalfPlu = MergeSource.SecondHalfPlu
+      baseDescription = zRutinas.Left(MergeSource.BaseDescription, 15, False)
+      auxDescription = zRutinas.Left(MergeSource.AuxDescription, 15, False)
+      description = zRutinas.Left(MergeSource.CombinedDescription, 40, False)
       ticketDescription = description
       kitchenDescription = description
       displayDescription = description
       proportionPlu = plu
-      department = MergeSource.bcvu
-      mainDepartment = MergeSource.bcvv
+      department = MergeSource.Department
+      mainDepartment = MergeSource.MainDepartment
       auxComboDepartment = MergeSource.SummaryNet
       auxComboMainDepartment = MergeSource.SummaryGross
-      Dim mergeTax As KeyValuePair(Of Decimal, Decimal) = MergeSource.bcwm
+      Dim mergeTax As KeyValuePair(Of Decimal, Decimal) = MergeSource.Tax
       taxCode = mergeTax.Key
       taxRate = mergeTax.Value
       printLevel = MergeSource.SummaryCash
       groupingType = MergeSource.SummaryCard
-      auxPrinters = MergeSource.bcwb
-      baseComboTheoreticalPrice = priceCalculator.Result.rsc
-      auxComboTheoreticalPrice = priceCalculator.Result.rsd
+      auxPrinters = MergeSource.AuxPrinters
+      baseComboTheoreticalPrice = priceCalculator.Result.Discount1
+      auxComboTheoreticalPrice = priceCalculator.Result.Discount2
       baseComboAverageCost = zDecimales.FPrecioAlmacen(MergeSource.SummaryVoucher)
       auxComboAverageCost = zDecimales.FPrecioAlmacen(MergeSource.SummaryTax)
       averageCost = zDecimales.FPrecioAlmacen((baseComboAverageCost + auxComboAverageCost) / 2D)
@@ -437,25 +437,25 @@ Partial Public Class OrderEntry
       auxComboLastCost = zDecimales.FPrecioAlmacen(MergeSource.SummaryTip)
       lastCost = zDecimales.FPrecioAlmacen((baseComboLastCost + auxComboLastCost) / 2D)
 
-      If MergeSource.bcwi Then
+      If MergeSource.HasPoints Then
         extraPoints = MergeSource.SummaryChange
-        pointsPerAmount = MergeSource.pwf(baseComboTheoreticalPrice, auxComboTheoreticalPrice)
-        giftPointsPerPoints = MergeSource.pwf(baseComboTheoreticalPrice, auxComboTheoreticalPrice, pointsPerAmount)
+        pointsPerAmount = MergeSource.PointsPerAmount(baseComboTheoreticalPrice, auxComboTheoreticalPrice)
+        giftPointsPerPoints = MergeSource.GiftPointsPerPoints(baseComboTheoreticalPrice, auxComboTheoreticalPrice, pointsPerAmount)
       Else
         extraPoints = 0D
         pointsPerAmount = 0D
         giftPointsPerPoints = 0D
       End If
 
-      If MergeSource.bcwk Then
+      If MergeSource.IsGift Then
         giftPointsRequired = MergeSource.SummaryRefund
       Else
         giftPointsRequired = 0D
       End If
 
       breakdownType = CType(2, TiposDesgloseComandas)
-      breakdownCode = MergeSource.bcvs
-      secondHalfBreakdownCode = MergeSource.bcvt
+      breakdownCode = MergeSource.BreakdownCode
+      secondHalfBreakdownCode = MergeSource.SecondHalfBreakdownCode
     End If
 
     descriptionModified = False
@@ -536,7 +536,7 @@ Partial Public Class OrderEntry
       End If
 
       ' newPrice is never initialised here, so it is 0 unless the handler sets it.
-      _priceChange?.Invoke(description, priceCalculator.Result.rsk, newPrice, priceCancelled)
+      _priceChange?.Invoke(description, priceCalculator.Result.RoundedPrice1, newPrice, priceCancelled)
 
       ' An accepted price marks the line as manually priced, through IsHalfPrice, which becomes
       ' Precio_Manual. When not eat-in, the entered price sets rsa/rsk, and rsk becomes
@@ -546,11 +546,11 @@ Partial Public Class OrderEntry
         priceCalculator.IsHalfPrice = True
 
         If Not priceCalculator.IsEatIn Then
-          priceCalculator.Result.rsa = newPrice
-          priceCalculator.Result.rsk = zDecimales.FPrecio(priceCalculator.Result.rsa)
+          priceCalculator.Result.Price1 = newPrice
+          priceCalculator.Result.RoundedPrice1 = zDecimales.FPrecio(priceCalculator.Result.Price1)
         Else
-          priceCalculator.Result.rse = newPrice
-          priceCalculator.Result.rso = zDecimales.FPrecio(priceCalculator.Result.rse)
+          priceCalculator.Result.Price3 = newPrice
+          priceCalculator.Result.RoundedPrice3 = zDecimales.FPrecio(priceCalculator.Result.Price3)
         End If
       End If
     End If
@@ -567,7 +567,7 @@ Partial Public Class OrderEntry
 
     If Not skipPrompts AndAlso Not approximateWeight Then
       ' A False result from the scale cancels the line before any stock check.
-      If Not ScaleLock.VenderPLU(CashDesk.Codigo, isWeight, displayDescription, priceCalculator.Result.rsa, requestWeight,
+      If Not ScaleLock.VenderPLU(CashDesk.Codigo, isWeight, displayDescription, priceCalculator.Result.Price1, requestWeight,
                                  units, tare, isPresetTare, weighedAmount, scaleFlag, _isWeighing, AppConfig.Settings.WeighingOptions) Then
         Return Nothing
       End If
@@ -576,14 +576,14 @@ Partial Public Class OrderEntry
       ' line.
       weighingId = ScaleLock.IdentificadorPesaje()
 
-      If Not oce(isWeight, description, displayDescription, zDecimales.FUds(units), priceCalculator.Result.rsk,
-                 zDecimales.FPorcentaje(priceCalculator.Result.rsf), priceCalculator.IsEatIn, priceCalculator.IsMixed) Then
+      If Not oce(isWeight, description, displayDescription, zDecimales.FUds(units), priceCalculator.Result.RoundedPrice1,
+                 zDecimales.FPorcentaje(priceCalculator.Result.Price4), priceCalculator.IsEatIn, priceCalculator.IsMixed) Then
         Return Nothing
       End If
 
       ' The journal amount is units × rsa: 0.750 × 12.00 = 9.00.
       If _isWeighing Then
-        TicketPrinter.agzx(displayDescription, units, priceCalculator.Result.rsa, units * priceCalculator.Result.rsa, isWeight)
+        TicketPrinter.agzx(displayDescription, units, priceCalculator.Result.Price1, units * priceCalculator.Result.Price1, isWeight)
       End If
     End If
 
@@ -645,11 +645,11 @@ Partial Public Class OrderEntry
     line.PLU = plu
     line.Descripcion = description
     line.Unidades = zDecimales.FUds(units)
-    line.Precio = priceCalculator.Result.rsk
+    line.Precio = priceCalculator.Result.RoundedPrice1
     line.Suplemento = 0D
     line.Total_Sin_Dto_Linea = 0D
-    line.Dto1_Pct = priceCalculator.Result.rsf
-    line.Dto1_De_Pct = priceCalculator.Result.rsf > 0D
+    line.Dto1_Pct = priceCalculator.Result.Price4
+    line.Dto1_De_Pct = priceCalculator.Result.Price4 > 0D
     line.Dto2_Pct = 0D
     line.Dto1_Importe = 0D
     line.Dto2_Importe = 0D
@@ -689,7 +689,7 @@ Partial Public Class OrderEntry
     line.Linea_Apertura_Auto = False
     line.Personal = priceCalculator.IsPromotion
     line.Regalo = priceCalculator.IsMixed
-    line.Hora_Feliz = priceCalculator.Result.rsq
+    line.Hora_Feliz = priceCalculator.Result.Flag2
     line.Precio_Manual = priceCalculator.IsHalfPrice
     line.Dto1_Manual = False
     line.Dos_Por_Uno = False
@@ -698,10 +698,10 @@ Partial Public Class OrderEntry
     line.Descripcion_Modificada = descriptionModified
     line.Confir_Peso_Importe = warnPriceWeightChange
     line.No_Avisar_Si_Precio_O_Unid_Cero = noWarnIfZero
-    line.Precio_Teorico_Venta = priceCalculator.Result.rsl
-    line.Precio_Sin_Invita = priceCalculator.Result.rso
+    line.Precio_Teorico_Venta = priceCalculator.Result.RoundedPrice2
+    line.Precio_Sin_Invita = priceCalculator.Result.RoundedPrice3
     line.Suplemento_Sin_Invita = 0D
-    line.Dto1_Pct_Sin_Invita = priceCalculator.Result.rsg
+    line.Dto1_Pct_Sin_Invita = priceCalculator.Result.Price5
     line.Dto1_Importe_Sin_Invita = 0D
     ' Costs are scaled to the portion sold: a last cost of 3.00 with quantity 0.5 stores 1.50.
     line.UPC = zDecimales.FPrecioAlmacen(lastCost * proportionQuantity)
@@ -776,7 +776,7 @@ Partial Public Class OrderEntry
     ' A store offer of type 1 marks the line as offer type 2 and prefixes all four descriptions.
     ' The prefix is added only if Descripcion does not already start with it, compared ordinally
     ' and case-sensitively. Truncating to 40 after prefixing cuts the end of the text.
-    If priceCalculator.Result.rsr AndAlso storeOfferType = 1D Then
+    If priceCalculator.Result.IsActive AndAlso storeOfferType = 1D Then
       line.Tipo_Articulo_Oferta_Tda = 2D
 
       If offerTextPrefix.Trim() <> "" AndAlso Not line.Descripcion.StartsWith(offerTextPrefix.Trim(), StringComparison.Ordinal) Then
@@ -847,7 +847,7 @@ Partial Public Class OrderEntry
     line.TyCD3 = sizeColor.NumD3
     line.TyCNombre_D3 = sizeColor.NombreD3
     line.TyCDescripcion_D3 = sizeColor.DescripcionD3
-    line.Rebajas = priceCalculator.Result.rst
+    line.Rebajas = priceCalculator.Result.IsExempt
     line.Temporada = article.Temporada
     line.Temporada_Activa = _configuration.DiscountTermsText
     line.Obligatoriedad_Menu = True

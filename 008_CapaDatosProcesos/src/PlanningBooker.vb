@@ -84,12 +84,12 @@ Partial Public Class PlanningBooker
             End If
 
             Dim lintEmployee As Integer
-            ' The employee is changed only when the email resolves with status badh.tlt. Otherwise
+            ' The employee is changed only when the email resolves with status EmployeeQueryKindZero. Otherwise
             ' lintEmployee stays 0 and the current CodEmpleado is kept.
             Dim lEmployeeRoot As EmployeeQuery = zDocumentPrinter.lez(pwcService.EmployeeEmail)
             lintEmployee = 0
-            If lEmployeeRoot.GetStatus = EmployeeQuery.badh.tlt Then
-                lintEmployee = lEmployeeRoot.GetData.Id
+            If lEmployeeRoot.GetStatus() = EmployeeQuery.EmployeeQueryKind.EmployeeQueryKindZero Then
+                lintEmployee = lEmployeeRoot.GetData().Id
             End If
 
             ' Constraints are off while the key columns are rewritten one at a time, so

@@ -300,23 +300,23 @@ Partial Public Class StockSummaryBuilder
             Select Case tipoValoracion
                 Case 2      'Valorar A precios marcados en Factura + IVA
                     If articulo.Leer(fila.CodArticulo) Then
-                        codIva = articulo.yby.Cod_IVA_Compra
+                        codIva = articulo.Article.Cod_IVA_Compra
                         If tipoIva.Leer(codIva) Then
                             ' Example: valuation 100 with Iva 21 gives 100 * 1.21 = 121. If the
                             ' article or its purchase VAT code cannot be read, the valuation stays
                             ' unchanged and unrounded.
-                            valorConIva = fila.Valoracion * (1 + (tipoIva.aikm.Iva / 100))
+                            valorConIva = fila.Valoracion * (1 + (tipoIva.Cabecera.Iva / 100))
                             fila.Valoracion = CapaUtil.zDecimales.FPrecio(valorConIva)
                         End If
                     End If
 
                 Case 3      'Valorar A precios marcados en factura + IVA + Recargo
                     If articulo.Leer(fila.CodArticulo) Then
-                        codIva = articulo.yby.Cod_IVA_Compra
+                        codIva = articulo.Article.Cod_IVA_Compra
                         If tipoIva.Leer(codIva) Then
                             ' Surcharge is always added here. Example: 100 with Iva 21 and Recargo
                             ' 5.2 gives 126.2.
-                            valorConIva = fila.Valoracion * (1 + ((tipoIva.aikm.Iva + tipoIva.aikm.Recargo) / 100))
+                            valorConIva = fila.Valoracion * (1 + ((tipoIva.Cabecera.Iva + tipoIva.Cabecera.Recargo) / 100))
                             fila.Valoracion = CapaUtil.zDecimales.FPrecio(valorConIva)
                         End If
                     End If
@@ -327,18 +327,18 @@ Partial Public Class StockSummaryBuilder
                         ' article's rates. The valuation is then only passed through FPrecio.
                         pctIva = 0
                         pctRecargo = 0
-                        codIva = articulo.yby.Cod_IVA_Compra
+                        codIva = articulo.Article.Cod_IVA_Compra
                         If tipoIva.Leer(codIva) Then
-                            pctIva = tipoIva.aikm.Iva
-                            pctRecargo = tipoIva.aikm.Recargo
+                            pctIva = tipoIva.Cabecera.Iva
+                            pctRecargo = tipoIva.Cabecera.Recargo
                         End If
                         porcentaje = pctIva
                         ' The surcharge is added only when the default supplier code is above 0,
                         ' the supplier can be read, and it has Recargo_Equivalencia set. Otherwise
                         ' only VAT applies.
-                        If articulo.yby.Proveedor_Por_Defecto > 0 Then
-                            If proveedor.Leer(articulo.yby.Proveedor_Por_Defecto) Then
-                                If proveedor.ajdy.Recargo_Equivalencia Then
+                        If articulo.Article.Proveedor_Por_Defecto > 0 Then
+                            If proveedor.Leer(articulo.Article.Proveedor_Por_Defecto) Then
+                                If proveedor.Cabecera.Recargo_Equivalencia Then
                                     porcentaje = porcentaje + pctRecargo
                                 End If
                             End If
@@ -360,7 +360,7 @@ Partial Public Class StockSummaryBuilder
             End If
             ' Rows for which ygs returns True are dropped whatever their stock. This check runs
             ' only on rows that survived the zero-stock check.
-            If borrada = False AndAlso ArticuloMantenimiento.ygs(fila.CodArticulo) = True Then
+            If borrada = False AndAlso ArticuloMantenimiento.IsInactive(fila.CodArticulo) = True Then
                 fila.Delete()
             End If
         Next

@@ -87,7 +87,7 @@ Partial Public Class StockSummaryBuilder
 			' A document that cannot be read is skipped without any message. The same holds for
 			' every replay loop below.
 			If ClaseStocksIni.Leer(CodAlmacen) Then
-				ClaseStocksIni.ajtg(True)
+				ClaseStocksIni.ActualizarStock(Nothing)
 			End If
 		Next
 
@@ -129,14 +129,14 @@ Partial Public Class StockSummaryBuilder
 			' just the notes whose flag is 'False'.
 			Adaptador.Fill(b_AlbaranesC_Cabecera, "*", "AlbaranesC_Cabecera", "PrecioCosteActualizar = 'False'", "Serie_Albaran,Codigo", False, True, "")
 		End If
-		AlbaranesCPost.xxe = True
+		AlbaranesCPost.ModoRecalculo = True
 		For Each RLinPost As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow In b_AlbaranesC_Cabecera.Select
 			With RLinPost
 				ClaveAlbaran = .Serie_Albaran
 				NumAlbaran = .Codigo
 				_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8737), ClaveAlbaran, NumAlbaran))
 				If AlbaranesCPost.Leer(ClaveAlbaran, NumAlbaran) Then
-					MensError = AlbaranesCPost.xzn(True)
+					MensError = AlbaranesCPost.ActualizarStock(Nothing)
 					' An error from one note is shown and the loop goes on with the next, so one
 					' run can raise several messages.
 					If MensError <> "" Then
@@ -145,7 +145,7 @@ Partial Public Class StockSummaryBuilder
 				End If
 			End With
 		Next
-		If Not AlbaranesCPost.xzz Then
+		If Not AlbaranesCPost.TodoActualizado Then
 			zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(8738), MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 		End If
 
@@ -164,7 +164,7 @@ Partial Public Class StockSummaryBuilder
 			' document number. Regularizations, manufacturing and lot transfers below work the
 			' same way.
 			If ClaseTraspasoAlm.Leer(FechaTraspaso) Then
-				MensError = ClaseTraspasoAlm.akhn(True)
+				MensError = ClaseTraspasoAlm.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -202,7 +202,7 @@ Partial Public Class StockSummaryBuilder
 			FechaFabric = RLinFab.Fecha
 			_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8741), FechaFabric))
 			If ClaseFabricac.Leer(FechaFabric) Then
-				MensError = ClaseFabricac.aigt(True)
+				MensError = ClaseFabricac.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -221,7 +221,7 @@ Partial Public Class StockSummaryBuilder
 			FechaLoteTrasp = RLinLtT.Fecha
 			_changeHandler?.Invoke(String.Format(Traducs.Traducs.Traduc(8742), FechaLoteTrasp))
 			If ClaseLtsTraspas.Leer(FechaLoteTrasp) Then
-				MensError = ClaseLtsTraspas.aiqo(True)
+				MensError = ClaseLtsTraspas.ActualizarStock(Nothing)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -251,7 +251,7 @@ Partial Public Class StockSummaryBuilder
 			End With
 		Next
 
-		ajlh()
+		ReplaySalesMovements()
 
 		' Optional last step that reads and saves every article again, after all stock figures
 		' have been rebuilt.
@@ -268,8 +268,8 @@ Partial Public Class StockSummaryBuilder
 			For Each RLin_Art_TMP As CapaDatos.DsArticulos.ArticulosRow In tabla.Select
 				'Hace que se vuelva a recalcular el codigo y lo graba
 				If BufferLotes.Leer(RLin_Art_TMP.Codigo) Then
-					BufferLotes.ycm = False 'Evita que se vuelva a poner el modo borrado (de fondo.Fill())
-					BufferLotes.yco = True 'Para que recalcule el código de barras
+					BufferLotes.ModoBorrado = False 'Evita que se vuelva a poner el modo borrado (de fondo.Fill())
+					BufferLotes.RecalcularCodigoBarras = True 'Para que recalcule el código de barras
 					BufferLotes.Grabar(False, True, True, True)
 
 					' Progress is reported only for articles that Leer found.
@@ -461,7 +461,7 @@ Partial Public Class StockSummaryBuilder
 		For Each RLin As CapaDatos_Stocks.DsStockInicial.StockInicial_CabeceraRow In b_StockInic.Select
 			CodAlmacen = RLin.Almacen
 			If ClaseStocksIni.Leer(CodAlmacen) Then
-				ClaseStocksIni.ajth(ArticulosAfectados)
+				ClaseStocksIni.ActualizarStock(ArticulosAfectados)
 			End If
 		Next
 
@@ -471,20 +471,20 @@ Partial Public Class StockSummaryBuilder
 		'----------------------------------------------------------------
 		'IMPORTANTE: Hay que hacer primero los albaranes a clientes y luego los albaranes de proveedor para que se procesen siempre los de proveedor (que son los que ajustan el coste de las compras) de forma posterior. De esta forma podemos asegurar que cualquier cambio de coste al final siempre se tiene en cuenta. Esto es MUY importante porque a veces un cliente nos han pedido que el albaran del proveedor refleje exactamente el coste con el que ha llegado la mercancia y ese coste siempre se debe respetar durante todos los calculos y procesos, por eso al grabar un albaran de proveedor se pone automaticamente el flag PrecioCosteActualizar para que nunca se modifique durante todo el proceso de actualizacion de stocks.
 		Adaptador.Fill(AlbaranesCTmp, "*", "AlbaranesC_Cabecera", "", "Serie_Albaran,Codigo", False, True, "")
-		AlbaranesCPost.xxe = True
+		AlbaranesCPost.ModoRecalculo = True
 		For Each RLinPost As CapaDatos_Stocks.DsAlbaranesC.AlbaranesC_CabeceraRow In AlbaranesCTmp.Select
 			With RLinPost
 				ClaveAlbaran = .Serie_Albaran
 				NumAlbaran = .Codigo
 				If AlbaranesCPost.Leer(ClaveAlbaran, NumAlbaran) Then
-					MensError = AlbaranesCPost.xzo(ArticulosAfectados)
+					MensError = AlbaranesCPost.ActualizarStock(ArticulosAfectados)
 					If MensError <> "" Then
 						zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 					End If
 				End If
 			End With
 		Next
-		If Not AlbaranesCPost.xzz Then
+		If Not AlbaranesCPost.TodoActualizado Then
 			zInterCU.MessageBoxOk(Traducs.Traducs.Traduc(8738), MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 		End If
 
@@ -496,7 +496,7 @@ Partial Public Class StockSummaryBuilder
 		For Each RLinPost As CapaDatos_Stocks.DsTraspasoAlmacenes.TraspasoAlmacenes_CabeceraRow In b_TraspasoAlmacenes_Cabecera.Select
 			FechaTraspaso = RLinPost.Fecha
 			If TraspAlmacenesCPost.Leer(FechaTraspaso) Then
-				MensError = TraspAlmacenesCPost.akho(ArticulosAfectados)
+				MensError = TraspAlmacenesCPost.ActualizarStock(ArticulosAfectados)
 				If MensError <> "" Then
 					zInterCU.MessageBoxOk(MensError, MessageBoxIcon.Hand, zMsgBox.EstiloBasico.Medio, 0, False)
 				End If
@@ -535,6 +535,29 @@ Partial Public Class StockSummaryBuilder
 			End With
 		Next
 
-		ajli(ArticulosAfectados)
+		ReplaySalesMovements(ArticulosAfectados)
 	End Sub
+
+	''' <summary>
+	''' Books the stored daily sales movements (Ventas_Movimientos_Stock) to stock again, day by
+	''' day, after the counters were cleared: all of them, or only those of the given articles.
+	''' </summary>
+	Private Shared Sub ReplaySalesMovements(Optional ByVal articles As HashSet(Of Decimal) = Nothing)
+		Dim adapter As New CapaUtil.zTableAdapter
+		Dim movements As New CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_StockDataTable
+		adapter.Fill(movements, "*", "Ventas_Movimientos_Stock", "", "Fecha,Almacen,Articulo", True, True, "")
+		Dim stock As New CapaDatos_Stocks.DsStock.DTStockDataTable
+		Dim day As Date = Date.MinValue
+		For Each movement As CapaDatos_Stocks.DsResumenVentas.Ventas_Movimientos_StockRow In movements.Select("", "Fecha")
+			If articles IsNot Nothing AndAlso Not articles.Contains(movement.Articulo) Then Continue For
+			If movement.Fecha <> day AndAlso stock.Count > 0 Then
+				PostStockMovements(stock, MovementKind.Venta, day)
+				stock = New CapaDatos_Stocks.DsStock.DTStockDataTable
+			End If
+			day = movement.Fecha
+			stock.AddDTStockRow(movement.Fecha, movement.Articulo, movement.Almacen, 0, 0, 0, If(movement.IsNull("Uds"), 0D, movement.Uds), 0, 0, 0)
+		Next
+		If stock.Count > 0 Then PostStockMovements(stock, MovementKind.Venta, day)
+	End Sub
+
 End Class

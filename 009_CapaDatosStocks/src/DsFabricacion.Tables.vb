@@ -7,6 +7,7 @@ Partial Public Class DsFabricacion
     Inherits Global.System.Data.DataSet
 
     Private tableFabricacion_Cabecera As Fabricacion_CabeceraDataTable
+
     Private tableFabricacion_Lineas As Fabricacion_LineasDataTable
 
     Public Sub New()
@@ -24,8 +25,7 @@ Partial Public Class DsFabricacion
         End Get
     End Property
 
-    <Global.System.ComponentModel.Browsable(false),  _
-     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    <Global.System.ComponentModel.Browsable(false), Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property Fabricacion_Lineas() As Fabricacion_LineasDataTable
         Get
             Return Me.tableFabricacion_Lineas
@@ -71,6 +71,8 @@ Partial Public Class DsFabricacion
     End Sub
 
     Public Delegate Sub Fabricacion_CabeceraRowChangeEventHandler(ByVal sender As Object, ByVal e As Fabricacion_CabeceraRowChangeEvent)
+
+    Public Delegate Sub Fabricacion_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Fabricacion_LineasRowChangeEvent)
 
     Partial Public Class Fabricacion_CabeceraDataTable
         Inherits Global.System.Data.TypedTableBase(Of Fabricacion_CabeceraRow)
@@ -509,15 +511,20 @@ Partial Public Class DsFabricacion
         End Property
     End Class
 
-    Public Delegate Sub Fabricacion_LineasRowChangeEventHandler(ByVal sender As Object, ByVal e As Fabricacion_LineasRowChangeEvent)
-
     Partial Public Class Fabricacion_LineasDataTable
         Inherits Global.System.Data.TypedTableBase(Of Fabricacion_LineasRow)
+
         Private columnCodigo As Global.System.Data.DataColumn
+
         Private columnLinea As Global.System.Data.DataColumn
+
         Private columnCod_Articulo As Global.System.Data.DataColumn
+
         Private columnDescripcion As Global.System.Data.DataColumn
-        Private columnUds As Global.System.Data.DataColumn
+
+        Private columnUnidades As Global.System.Data.DataColumn
+
+        Private columnObservaciones As Global.System.Data.DataColumn
 
         Public Sub New()
             MyBase.New
@@ -525,22 +532,6 @@ Partial Public Class DsFabricacion
             Me.BeginInit
             Me.InitClass
             Me.EndInit
-        End Sub
-
-        Friend Sub New(ByVal table As Global.System.Data.DataTable)
-            MyBase.New
-            Me.TableName = table.TableName
-            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
-                Me.CaseSensitive = table.CaseSensitive
-            End If
-            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
-                Me.Locale = table.Locale
-            End If
-            If (table.Namespace <> table.DataSet.Namespace) Then
-                Me.Namespace = table.Namespace
-            End If
-            Me.Prefix = table.Prefix
-            Me.MinimumCapacity = table.MinimumCapacity
         End Sub
 
         Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
@@ -567,9 +558,15 @@ Partial Public Class DsFabricacion
             End Get
         End Property
 
-        Public ReadOnly Property UdsColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property UnidadesColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnUds
+                Return Me.columnUnidades
+            End Get
+        End Property
+
+        Public ReadOnly Property ObservacionesColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnObservaciones
             End Get
         End Property
 
@@ -598,9 +595,9 @@ Partial Public Class DsFabricacion
             Me.Rows.Add(row)
         End Sub
 
-        Public Overloads Function AddFabricacion_LineasRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Cod_Articulo As Decimal, ByVal Descripcion As String, ByVal Uds As Decimal) As Fabricacion_LineasRow
+        Public Overloads Function AddFabricacion_LineasRow(ByVal Codigo As Decimal, ByVal Linea As Decimal, ByVal Cod_Articulo As Decimal, ByVal Descripcion As String, ByVal Unidades As Decimal, ByVal Observaciones As String) As Fabricacion_LineasRow
             Dim rowFabricacion_LineasRow As Fabricacion_LineasRow = CType(Me.NewRow,Fabricacion_LineasRow)
-            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Cod_Articulo, Descripcion, Uds}
+            Dim columnValuesArray() As Object = New Object() {Codigo, Linea, Cod_Articulo, Descripcion, Unidades, Observaciones}
             rowFabricacion_LineasRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowFabricacion_LineasRow)
             Return rowFabricacion_LineasRow
@@ -625,7 +622,8 @@ Partial Public Class DsFabricacion
             Me.columnLinea = MyBase.Columns("Linea")
             Me.columnCod_Articulo = MyBase.Columns("Cod_Articulo")
             Me.columnDescripcion = MyBase.Columns("Descripcion")
-            Me.columnUds = MyBase.Columns("Uds")
+            Me.columnUnidades = MyBase.Columns("Unidades")
+            Me.columnObservaciones = MyBase.Columns("Observaciones")
         End Sub
 
         Private Sub InitClass()
@@ -637,8 +635,10 @@ Partial Public Class DsFabricacion
             MyBase.Columns.Add(Me.columnCod_Articulo)
             Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnDescripcion)
-            Me.columnUds = New Global.System.Data.DataColumn("Uds", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnUds)
+            Me.columnUnidades = New Global.System.Data.DataColumn("Unidades", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnUnidades)
+            Me.columnObservaciones = New Global.System.Data.DataColumn("Observaciones", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnObservaciones)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo, Me.columnLinea}, true))
             Me.columnCodigo.AllowDBNull = false
             Me.columnLinea.AllowDBNull = false
@@ -683,6 +683,7 @@ Partial Public Class DsFabricacion
 
     Partial Public Class Fabricacion_LineasRow
         Inherits Global.System.Data.DataRow
+
         Private tableFabricacion_Lineas As Fabricacion_LineasDataTable
 
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -703,14 +704,6 @@ Partial Public Class DsFabricacion
             End Set
         End Property
 
-        Public Function IsCodigoNull() As Boolean
-            Return Me.IsNull(Me.tableFabricacion_Lineas.CodigoColumn)
-        End Function
-
-        Public Sub SetCodigoNull()
-            Me(Me.tableFabricacion_Lineas.CodigoColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property Linea() As Decimal
             Get
                 Try 
@@ -723,14 +716,6 @@ Partial Public Class DsFabricacion
                 Me(Me.tableFabricacion_Lineas.LineaColumn) = value
             End Set
         End Property
-
-        Public Function IsLineaNull() As Boolean
-            Return Me.IsNull(Me.tableFabricacion_Lineas.LineaColumn)
-        End Function
-
-        Public Sub SetLineaNull()
-            Me(Me.tableFabricacion_Lineas.LineaColumn) = Global.System.Convert.DBNull
-        End Sub
 
         Public Property Cod_Articulo() As Decimal
             Get
@@ -745,14 +730,6 @@ Partial Public Class DsFabricacion
             End Set
         End Property
 
-        Public Function IsCod_ArticuloNull() As Boolean
-            Return Me.IsNull(Me.tableFabricacion_Lineas.Cod_ArticuloColumn)
-        End Function
-
-        Public Sub SetCod_ArticuloNull()
-            Me(Me.tableFabricacion_Lineas.Cod_ArticuloColumn) = Global.System.Convert.DBNull
-        End Sub
-
         Public Property Descripcion() As String
             Get
                 Try 
@@ -766,40 +743,39 @@ Partial Public Class DsFabricacion
             End Set
         End Property
 
-        Public Function IsDescripcionNull() As Boolean
-            Return Me.IsNull(Me.tableFabricacion_Lineas.DescripcionColumn)
-        End Function
-
-        Public Sub SetDescripcionNull()
-            Me(Me.tableFabricacion_Lineas.DescripcionColumn) = Global.System.Convert.DBNull
-        End Sub
-
-        Public Property Uds() As Decimal
+        Public Property Unidades() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableFabricacion_Lineas.UdsColumn),Decimal)
+                    Return CType(Me(Me.tableFabricacion_Lineas.UnidadesColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'Uds' in table 'Fabricacion_Lineas' is DBNull.", e)
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Unidades' in table 'Fabricacion_Lineas' is DBNull.", e)
                 End Try
             End Get
             Set
-                Me(Me.tableFabricacion_Lineas.UdsColumn) = value
+                Me(Me.tableFabricacion_Lineas.UnidadesColumn) = value
             End Set
         End Property
 
-        Public Function IsUdsNull() As Boolean
-            Return Me.IsNull(Me.tableFabricacion_Lineas.UdsColumn)
-        End Function
-
-        Public Sub SetUdsNull()
-            Me(Me.tableFabricacion_Lineas.UdsColumn) = Global.System.Convert.DBNull
-        End Sub
+        Public Property Observaciones() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableFabricacion_Lineas.ObservacionesColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Observaciones' in table 'Fabricacion_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableFabricacion_Lineas.ObservacionesColumn) = value
+            End Set
+        End Property
 
     End Class
 
     Public Class Fabricacion_LineasRowChangeEvent
         Inherits Global.System.EventArgs
+
         Private eventRow As Fabricacion_LineasRow
+
         Private eventAction As Global.System.Data.DataRowAction
 
         Public Sub New(ByVal row As Fabricacion_LineasRow, ByVal action As Global.System.Data.DataRowAction)
