@@ -154,6 +154,216 @@ Partial Public Class CashClosing
         Turno = If(Tabla(0).IsNull("Turno_Activo"), 0, CInt(Tabla(0).Turno_Activo))
         Return True
     End Function
+
+    ''' <summary>
+    ''' Set when only the ticket part of the closing is printed: no question is asked before the
+    ''' automatic reports.
+    ''' </summary>
+    Public bSoloTrozoTicket As Boolean
+
+    ''' <summary>
+    ''' The sales of the loaded cash day: the net amount of its sales lines (concepts 0 to 99).
+    ''' </summary>
+    Private Function CalculoVentas() As Decimal
+        Dim Importe As Decimal = 0
+        SumarRangoFormasPago(0, CashConcept.FormaPagoInicial, CashConcept.FormaPagoFinal, False, 0D, Importe)
+        Return Importe
+    End Function
+
+    ''' <summary>
+    ''' The counted cash of shift Turno (every shift when it is 0 or less) by payment method, from
+    ''' the cash-count lines: Tipos(n) is the payment method n when it was counted (1 is cash, the
+    ''' slot the deposit goes to), Descripciones(n) its name and Importes(n) the amount. The arrays
+    ''' hold 100 slots; slot 0 is not used.
+    ''' </summary>
+    Public Sub LeerDesgloseCaja(ByVal Turno As Integer, ByRef Tipos() As Decimal, ByRef Descripciones() As String, ByRef Importes() As Decimal)
+        ReDim Tipos(99)
+        ReDim Descripciones(99)
+        ReDim Importes(99)
+        For i As Integer = 0 To 99
+            Descripciones(i) = ""
+        Next
+        If Lin(4) Is Nothing Then Return
+
+        For Each R As CapaDatos.DsCaja.Caja_LineasArqueoRow In Lin(4).Select()
+            If R.IsNull("FormaPago") Then Continue For
+            If Turno > 0 AndAlso (R.IsNull("Turno") OrElse R.Turno <> Turno) Then Continue For
+            Dim Indice As Integer = CInt(R.FormaPago)
+            If Indice < 1 OrElse Indice > 99 Then Continue For
+            Tipos(Indice) = R.FormaPago
+            Descripciones(Indice) = NombreFormaPago(R.FormaPago)
+            Importes(Indice) += If(R.IsNull("Importe"), 0D, R.Importe)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The sales of the loaded cash day by payment method, every shift: FormasPago(n) is the
+    ''' payment method n when it has sales (1 is cash), Descripciones(n) its name and Importes(n) the
+    ''' net amount. The arrays hold 100 slots; slot 0 is not used.
+    ''' </summary>
+    Public Sub ysc(ByRef FormasPago() As Decimal, ByRef Descripciones() As String, ByRef Importes() As Decimal)
+        ReDim FormasPago(99)
+        ReDim Descripciones(99)
+        ReDim Importes(99)
+        For i As Integer = 0 To 99
+            Descripciones(i) = ""
+        Next
+        If Lin(1) Is Nothing Then Return
+
+        For Each R As CapaDatos.DsCaja.Caja_LineasRow In Lin(1).Select()
+            If R.IsNull("Num_Concepto") OrElse R.Num_Concepto > CashConcept.FormaPagoFinal OrElse R.IsNull("FormaPago") Then Continue For
+            Dim Indice As Integer = CInt(R.FormaPago)
+            If Indice < 1 OrElse Indice > 99 Then Continue For
+            FormasPago(Indice) = R.FormaPago
+            If Descripciones(Indice) = "" Then
+                Descripciones(Indice) = If(R.IsNull("Desc_FormaPago"), NombreFormaPago(R.FormaPago), R.Desc_FormaPago)
+            End If
+            Importes(Indice) += If(R.IsNull("Importe_Entrada"), 0D, R.Importe_Entrada) - If(R.IsNull("Importe_Salida"), 0D, R.Importe_Salida)
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The concepts of the orders opened and closed before the sale (bar and restaurant orders),
+    ''' which the sales sum leaves out.
+    ''' </summary>
+    Public Shared Function TicketsSumarPreventas() As Integer()
+        Return New Integer() {CashConcept.ComandaBar, CashConcept.ComandaRestaurante}
+    End Function
+
+    ''' <summary>
+    ''' Records the closing amounts of a credit note: what was handed over and the change given.
+    ''' The amount paid back is already in its payments.
+    ''' </summary>
+    Public Shared Sub RegistrarAbono(ByVal Documento As DocumentoVenta, ByVal ImportePagado As Decimal, ByVal ImporteEntregado As Decimal, ByVal ImporteCambio As Decimal)
+        Documento.Cabecera.Importe_Entregado = ImporteEntregado
+        Documento.Cabecera.Cambio = ImporteCambio
+    End Sub
+
+    ''' <summary>
+    ''' Writes the payments of a saved document into the cash of its terminal and day: one cash
+    ''' line a shift and payment method (concept = the payment method), with the amount in or out,
+    ''' and one sub-line per payment with the document it belongs to. The cash day is created when
+    ''' it does not exist yet.
+    ''' </summary>
+    Public Shared Sub RegistrarDocumento(ByVal Documento As DocumentoVenta)
+        If Documento Is Nothing OrElse Documento.Lin(8) Is Nothing Then Return
+        Dim Pagos() As DataRow = Documento.Lin(8).Select()
+        If Pagos.Length = 0 Then Return
+
+        Dim Cab As CapaDatos.DsDocumentos.Documentos_CabeceraRow = Documento.Cabecera
+        Dim Caja As New CashClosing(True, True, False, False)
+        If Not Caja.Leer(Cab.Terminal, Cab.Fecha.Date) Then
+            Caja.Nuevo(Cab.Terminal, Cab.Fecha.Date)
+            Caja.Cabecera.Terminal = Cab.Terminal
+            Caja.Cabecera.Fecha = Cab.Fecha.Date
+            Caja.Cabecera.Turno_Activo = Cab.Turno
+        End If
+
+        For Each Pago As CapaDatos.DsDocumentos.Documentos_PagosRow In Pagos
+            If Pago.Pago_Aplazado OrElse Pago.Importe_Pago = 0 Then Continue For
+
+            Dim Linea As CapaDatos.DsCaja.Caja_LineasRow = Nothing
+            For Each R As CapaDatos.DsCaja.Caja_LineasRow In Caja.Lin(1).Select(String.Format("Turno = {0} AND FormaPago = {1} AND Num_Concepto = {1}", zSQL.Numero(Cab.Turno), zSQL.Numero(Pago.Forma_Pago)))
+                Linea = R
+                Exit For
+            Next
+            If Linea Is Nothing Then
+                Linea = DirectCast(Caja.Lin(1).NewRow, CapaDatos.DsCaja.Caja_LineasRow)
+                Linea.Terminal = Cab.Terminal
+                Linea.Fecha = Cab.Fecha.Date
+                Linea.Linea = Caja.Lineas_MaximoValorEntero(1) + 1
+                Linea.Turno = Cab.Turno
+                Linea.FormaPago = Pago.Forma_Pago
+                Linea.Desc_FormaPago = NombreFormaPago(Pago.Forma_Pago)
+                Linea.Num_Concepto = Pago.Forma_Pago
+                Linea.Concepto = Linea.Desc_FormaPago
+                Linea.Importe_Entrada = 0
+                Linea.Importe_Salida = 0
+                Linea.Desglose = True
+                Linea.Num_Impresiones = 0
+                Linea.Empleado = Cab.Empleado_Cierre
+                Caja.Lin(1).Rows.Add(Linea)
+            End If
+            If Pago.Importe_Pago > 0 Then
+                Linea.Importe_Entrada += Pago.Importe_Pago
+            Else
+                Linea.Importe_Salida -= Pago.Importe_Pago
+            End If
+            Linea.Entrada_Salida = If(Linea.Importe_Entrada >= Linea.Importe_Salida, 1, 2)
+
+            Dim SubLinea As CapaDatos.DsCaja.Caja_SubLineasRow = DirectCast(Caja.Lin(2).NewRow, CapaDatos.DsCaja.Caja_SubLineasRow)
+            SubLinea.Terminal = Cab.Terminal
+            SubLinea.Fecha = Cab.Fecha.Date
+            SubLinea.Linea = Linea.Linea
+            SubLinea.SubLinea = Caja.Lin(2).Select(String.Format("Linea = {0}", zSQL.Numero(Linea.Linea))).Length + 1
+            SubLinea.Turno = Cab.Turno
+            SubLinea.DescripcionFP = Linea.Desc_FormaPago
+            SubLinea.Descripcion = Cab.Nombre_Cliente
+            SubLinea.Importe = Pago.Importe_Pago
+            SubLinea.Cod_Cliente = Cab.Codigo_Cliente
+            SubLinea.Tipo_Documento = Cab.Tipo
+            SubLinea.FechaDocumento_Igual_FechaApunte = True
+            SubLinea.EnviadoXfusion = False
+            SubLinea.Empleado = Pago.Empleado
+            SubLinea.FormaPago = Pago.Forma_Pago
+            SubLinea.SerieTpv = Cab.Serie
+            SubLinea.NumeroDoc = Cab.Numero
+            SubLinea.Num_Documento = Cab.Numero_Documento
+            Caja.Lin(2).Rows.Add(SubLinea)
+        Next
+
+        Caja.Grabar(False, True, True, True)
+    End Sub
+
+    ''' <summary>
+    ''' The description of a payment method, "" when it does not exist.
+    ''' </summary>
+    Private Shared Function NombreFormaPago(ByVal Codigo As Decimal) As String
+        Dim Tabla As New CapaDatos.DsFormasDePago.FormasDePagoDataTable
+        Dim Ta As New zTableAdapter
+        Ta.FillConParametros(Tabla, "*", "FormasDePago", "Codigo = @Codigo", New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Codigo)}, "", True)
+        If Tabla.Count = 0 OrElse Tabla(0).IsNull("Descripcion") Then Return ""
+        Return Tabla(0).Descripcion.Trim()
+    End Function
+#End Region
+
+#Region "Periodos archivados"
+    ''' <summary>
+    ''' The archived cash of a terminal (a period): setting the terminal reads its last closed cash
+    ''' day; bCopiaDePeriodosNecesarios tells whether it has one, dtFecha_Inicial_Periodo its date,
+    ''' and RecopiarArchivos loads its lines into Lin.
+    ''' </summary>
+    Private PeriodoTerminal As Decimal
+    Private PeriodoFecha As Date = zSQL.FechaMinima
+    Private PeriodoExiste As Boolean
+
+    Public Property iPeriodoCopiaHastaSeguimiento As Decimal
+        Get
+            Return PeriodoTerminal
+        End Get
+        Set(value As Decimal)
+            PeriodoTerminal = value
+            Dim Turno As Integer
+            PeriodoFecha = zSQL.FechaMinima
+            PeriodoExiste = ytp(CInt(value), PeriodoFecha, Turno)
+        End Set
+    End Property
+
+    Public ReadOnly Property bCopiaDePeriodosNecesarios As Boolean
+        Get
+            Return PeriodoExiste
+        End Get
+    End Property
+
+    Public ReadOnly Property dtFecha_Inicial_Periodo As Date
+        Get
+            Return PeriodoFecha
+        End Get
+    End Property
+
+    Public Sub RecopiarArchivos()
+        If PeriodoExiste Then Leer(PeriodoTerminal, PeriodoFecha)
+    End Sub
 #End Region
 
 

@@ -13,4 +13,13 @@ Public Class CashDrawer
     Desconocido
   End Enum
 
+  ''' <summary>
+  ''' Records an opening of the drawer for a payment of Importe.
+  ''' </summary>
+  Public Sub Abrir(ByVal Importe As Decimal)
+    _importe = Importe
+    _fechaApertura = Date.Now
+    _aperturas += 1
+  End Sub
+
 End Class

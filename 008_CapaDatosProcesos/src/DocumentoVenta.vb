@@ -301,7 +301,7 @@ Partial Public Class DocumentoVenta
                 Dim Indice As Decimal = X._paymentMethod.Codigo
                 Dim Importe As Decimal = -X._amount
 
-                MovimientoPago(Indice, Importe, .Fecha, .Terminal, False, False, "", EstadosCobros.Realizado, 0, 0, 0, "", TicketStatus.Ninguno)
+                MovimientoPago(Indice, Importe, .Fecha, .Terminal, False, False, "", EstadosCobros.Realizado, 0, 0, 0, "", TicketStatus.Open)
             Next
 
             .Num_Impresiones = 0
@@ -920,7 +920,7 @@ Partial Public Class DocumentoVenta
             ' against _paymentMethod.Codigo, this branch posts against FormaPago_Destino and keeps
             ' the amount's sign.
             For Each Pago As PaymentMethodAmount In pDocumento?.Lines
-                MovimientoPago(Pago._paymentMethod.FormaPago_Destino, Pago._amount, Cabecera.Fecha, Cabecera.Terminal, False, False, "", EstadosCobros.Realizado, 0, 0, 0, "", TicketStatus.Ninguno)
+                MovimientoPago(Pago._paymentMethod.FormaPago_Destino, Pago._amount, Cabecera.Fecha, Cabecera.Terminal, False, False, "", EstadosCobros.Realizado, 0, 0, 0, "", TicketStatus.Open)
             Next
         End If
 
@@ -1759,6 +1759,725 @@ Partial Public Class DocumentoVenta
 
         Return Datos
     End Function
+
+#Region "Creación, cobros y numeración"
+    ''' <summary>
+    ''' Payments handed to an invoice of delivery notes (Entries, one per payment method used).
+    ''' </summary>
+    Public Class PaymentSet
+        Public ReadOnly Entries As New List(Of PaymentEntry)
+    End Class
+
+    Public Class PaymentEntry
+        Public PaymentMethod As Decimal
+        Public Amount As Decimal
+        Public Terminal As Decimal
+        Public PaymentDate As Date
+    End Class
+
+    ''' <summary>
+    ''' The document a rectifying invoice corrects: its type (haf), series (hag), number (hah),
+    ''' date (hak), base (han), VAT (hao), surcharge (hap) and total (haq).
+    ''' </summary>
+    Public Class DocumentFlags
+        Public haf As CapaUtil.ModTiposTpv.TiposDocumento
+        Public hag As String = ""
+        Public hah As Decimal
+        Public hak As Date
+        Public han As Decimal
+        Public hao As Decimal
+        Public hap As Decimal
+        Public haq As Decimal
+    End Class
+
+    ''' <summary>
+    ''' Numbers handed out by ReservarNumero and not yet confirmed or released, by series. They
+    ''' belong to this process; the database holds only the saved documents and the series counter.
+    ''' </summary>
+    Private Shared ReadOnly NumerosReservados As New Dictionary(Of String, SortedSet(Of Decimal))
+
+    ''' <summary>
+    ''' Payment rows added by the last guv, which gvd takes out again.
+    ''' </summary>
+    Private PagosAnyadidos As New List(Of DataRow)
+
+    ''' <summary>
+    ''' Builds the document of a sale from the order and the closing data in Cabecera (payments,
+    ''' amount handed over, change), under Serie and Numero, and saves it. Importe1 to Importe3 come
+    ''' back with the amount collected, handed over and the change. Returns "" or the error.
+    ''' </summary>
+    Public Function CreateDocument(ByVal Documento As DocumentHeader, ByVal Pedido As Order2, ByVal Terminal As Decimal, ByVal Serie As String,
+                                   ByVal Numero As Decimal, ByVal Fecha As Date, ByVal Turno As Integer, ByVal Cliente As SalesDocumentBase,
+                                   ByVal DesdeHandy As Boolean, ByVal Venta As DatosVenta, ByVal Empleado As Decimal,
+                                   ByRef Importe1 As Decimal, ByRef Importe2 As Decimal, ByRef Importe3 As Decimal) As String
+
+        If Pedido Is Nothing OrElse Not Pedido.HayDatos() Then Return Traduc(21511)
+
+        MyBase.Nuevo(Serie, Numero)
+        Comanda = Pedido
+        DatosCliente = If(Cliente, New AnonymousLoyaltyAccount)
+        CargarDesdeComandas(Documento, Terminal, Serie, Numero, Fecha, Turno, DesdeHandy, Empleado)
+
+        Importe1 = ImporteCobrado
+        Importe2 = Cabecera.Importe_Entregado
+        Importe3 = Cabecera.Cambio
+
+        If Not Grabar(False, False, True, True) Then
+            Return If(CadenaExcepcion <> "", CadenaExcepcion, RapportErroresMantenimiento())
+        End If
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The amount collected: the payments already made, leaving out the deferred ones.
+    ''' </summary>
+    Public ReadOnly Property ImporteCobrado As Decimal
+        Get
+            Dim Total As Decimal = 0
+            If Lin(8) Is Nothing Then Return 0
+            For Each Pago As DsDocumentos.Documentos_PagosRow In Lin(8).Select()
+                If Pago.Pago_Aplazado OrElse Pago.Estado <> EstadosCobros.Realizado Then Continue For
+                Total += Pago.Importe_Pago
+            Next
+            Return Total
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Above this amount collected the document stays pending.
+    ''' </summary>
+    Private ReadOnly Property kwLimiteAplazarPagoSinCliente As Decimal
+        Get
+            Return ImporteCobrado
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when part of the document was left on the customer's account.
+    ''' </summary>
+    Public ReadOnly Property bbcb As Boolean
+        Get
+            Return Lin(8) IsNot Nothing AndAlso Lin(8).Select("Pago_Aplazado = True").Length > 0
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when the sale came from a scale (its barcode string or lines weighed on a scale).
+    ''' </summary>
+    Public ReadOnly Property bbce As Boolean
+        Get
+            If Cabecera.CadenaBalanzaBDP.Trim() <> "" Then Return True
+            Return Lin(1) IsNot Nothing AndAlso Lin(1).Select("Balanza_Fichero = True").Length > 0
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when the sale earned loyalty points.
+    ''' </summary>
+    Public ReadOnly Property bbch As Boolean
+        Get
+            Return Cabecera.Total_Puntos <> 0 OrElse Cabecera.Total_Puntos_Regalo <> 0
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when part of the sale was paid with points.
+    ''' </summary>
+    Public ReadOnly Property bbci As Boolean
+        Get
+            Return Cabecera.Importe_Pago_Puntos <> 0
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when the document has been invoiced.
+    ''' </summary>
+    Public ReadOnly Property bbcj As Boolean
+        Get
+            Return Cabecera.Facturado
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The number of payments in FormaPago; their amount is added to Importe.
+    ''' </summary>
+    Public Function gup(ByVal FormaPago As Decimal, ByRef Importe As Decimal) As Integer
+        Dim Cuantos As Integer = 0
+        For Each Pago As DsDocumentos.Documentos_PagosRow In Lin(8).Select(String.Format("Forma_Pago = {0}", zSQL.Numero(FormaPago)))
+            Cuantos += 1
+            Importe += Pago.Importe_Pago
+        Next
+        Return Cuantos
+    End Function
+
+    ''' <summary>
+    ''' True when any payment was made on another day than Fecha.
+    ''' </summary>
+    Public Function gut(ByVal Fecha As Date) As Boolean
+        For Each Pago As DsDocumentos.Documentos_PagosRow In Lin(8).Select()
+            If Pago.Fecha_Pago.Date <> Fecha.Date Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' True when any payment was taken on another terminal.
+    ''' </summary>
+    Public Function guu(ByVal Terminal As Decimal) As Boolean
+        For Each Pago As DsDocumentos.Documentos_PagosRow In Lin(8).Select()
+            If Pago.TPV_Pago <> Terminal Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Replaces the made payments with those of the new distribution in Documento, and takes its
+    ''' amount handed over, change, foreign currency amounts and points payment. Anterior is the
+    ''' document as it was; the amounts it had come back in Entregado, Cambio and Puntos.
+    ''' </summary>
+    Public Sub gwk(ByVal Documento As DocumentHeader, ByVal Anterior As DocumentoVenta, ByRef Entregado As Decimal, ByRef Cambio As Decimal, ByRef Puntos As Decimal)
+        Entregado = Anterior.Cabecera.Importe_Entregado
+        Cambio = Anterior.Cabecera.Cambio
+        Puntos = Anterior.Cabecera.Importe_Pago_Puntos
+
+        For Each Pago As DataRow In Lin(8).Select(String.Format("Estado = {0}", CInt(EstadosCobros.Realizado)))
+            Pago.Delete()
+        Next
+        If Documento.Lines IsNot Nothing Then
+            For Each Pago As PaymentMethodAmount In Documento.Lines
+                If Pago._amount = 0 Then Continue For
+                MovimientoPago(Pago._paymentMethod.FormaPago_Destino, Pago._amount, Date.Today, Cabecera.Terminal, False, False, "", EstadosCobros.Realizado, Cabecera.Empleado_Cierre, 0, 0, "", TicketStatus.Open)
+            Next
+        End If
+
+        Cabecera.Importe_Entregado = Documento.TipAmount
+        Cabecera.Cambio = Documento.ChangeAmount
+        Cabecera.Total_Entregado_Divisas_Gibraltar = Documento.ServiceCharge
+        Cabecera.Cambio_Divisas_Gibraltar = Documento.RoundingAmount
+        Cabecera.Pendiente = Cabecera.Total_Con_Propina > 0 AndAlso Cabecera.Total_Con_Propina > kwLimiteAplazarPagoSinCliente
+    End Sub
+
+    ''' <summary>
+    ''' Adds the payments of Pagos to the document (guv); gvd takes them out again when they could
+    ''' not be saved.
+    ''' </summary>
+    Public Sub guv(ByVal Pagos As PaymentSet)
+        PagosAnyadidos.Clear()
+        For Each Pago As PaymentEntry In Pagos.Entries
+            PagosAnyadidos.Add(MovimientoPago(Pago.PaymentMethod, Pago.Amount, Pago.PaymentDate, Pago.Terminal, False, False, "", EstadosCobros.Realizado, Cabecera.Empleado_Cierre, 0, 0, "", TicketStatus.Open))
+        Next
+        Cabecera.Pendiente = Cabecera.Total_Con_Propina > 0 AndAlso Cabecera.Total_Con_Propina > kwLimiteAplazarPagoSinCliente
+    End Sub
+
+    Public Sub gvd()
+        For Each Pago As DataRow In PagosAnyadidos
+            If Pago.RowState <> DataRowState.Deleted AndAlso Pago.RowState <> DataRowState.Detached Then Pago.Delete()
+        Next
+        PagosAnyadidos.Clear()
+        Cabecera.Pendiente = Cabecera.Total_Con_Propina > 0 AndAlso Cabecera.Total_Con_Propina > kwLimiteAplazarPagoSinCliente
+    End Sub
+
+    ''' <summary>
+    ''' Builds the invoice of a customer's delivery notes (Albaranes, all of Cliente, of SubCliente
+    ''' when it is not 0): one line per delivery-note line, or one per delivery note when Agrupar.
+    ''' </summary>
+    Public Sub gxo(ByVal Albaranes As DsDocumentos.Documentos_CabeceraDataTable, ByVal Cliente As Decimal, ByVal FechaDesde As Date, ByVal FechaHasta As Date,
+                   ByVal Serie As String, ByVal Agrupar As Boolean, ByVal SubCliente As Decimal, ByVal NombreSubCliente As String, ByVal Terminal As Decimal)
+
+        Dim Numero As Decimal = 0
+        ReservarNumero(Serie, Numero)
+        MyBase.Nuevo(Serie, Numero)
+
+        Dim Primero As DsDocumentos.Documentos_CabeceraRow = Nothing
+        For Each Albaran As DsDocumentos.Documentos_CabeceraRow In Albaranes
+            Primero = Albaran
+            Exit For
+        Next
+
+        With Cabecera
+            .Tipo = CapaUtil.ModTiposTpv.TiposDocumento.FacturaDeAlbaran
+            .Terminal = Terminal
+            .Fecha = Date.Today
+            .Fecha_Sistema = Date.Today
+            .Numero_Documento = NumeroDocumento(Serie, Numero)
+            .Hora_Apertura = Date.Now
+            .Hora_Cierre = .Hora_Apertura
+            .Codigo_Cliente = Cliente
+            .SubCliente = SubCliente
+            .Nombre_SubCliente = NombreSubCliente
+            If Primero IsNot Nothing Then
+                .Nombre_Cliente = Primero.Nombre_Cliente
+                .Nombre_Fiscal_Largo = Primero.Nombre_Fiscal_Largo
+                .Direccion_Cliente = Primero.Direccion_Cliente
+                .CP_Cliente = Primero.CP_Cliente
+                .Poblacion_Cliente = Primero.Poblacion_Cliente
+                .Provincia_Cliente = Primero.Provincia_Cliente
+                .Pais_Cliente = Primero.Pais_Cliente
+                .CIF_Cliente = Primero.CIF_Cliente
+                .TipoDocumento_Cliente = Primero.TipoDocumento_Cliente
+                .PaisResidencia_Cliente = Primero.PaisResidencia_Cliente
+                .Email_Cliente = Primero.Email_Cliente
+                .IVA_Incluido = Primero.IVA_Incluido
+            End If
+            .Nota_Cabecera1 = String.Format("{0:d} - {1:d}", FechaDesde, FechaHasta)
+        End With
+
+        For Each Albaran As DsDocumentos.Documentos_CabeceraRow In Albaranes
+            Dim LineasAlbaran As New DsDocumentos.Documentos_LineasDataTable
+            Dim Ta As New zTableAdapter
+            Ta.FillConParametros(LineasAlbaran, "*", "Documentos_Lineas", "Serie = @Serie AND Numero = @Numero",
+                                 New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Albaran.Serie), New SqlClient.SqlParameter("@Numero", Albaran.Numero)}, "Linea")
+
+            If Agrupar Then
+                Dim Linea As DsDocumentos.Documentos_LineasRow = DirectCast(Lin(1).NewRow, DsDocumentos.Documentos_LineasRow)
+                Linea.Linea = MyBase.Lineas_MaximoValorEntero(1) + 1
+                Linea.Descripcion = zRutinas.Left(Albaran.Numero_Documento & " " & Albaran.Fecha.ToShortDateString(), 40)
+                Linea.Unidades = 1
+                Linea.Precio = Albaran.Total_Documento
+                Linea.Total_Sin_Dto_Linea = Albaran.Total_Documento
+                Linea.Total_Linea = Albaran.Total_Documento
+                Linea.IVA_Incluido = Albaran.IVA_Incluido
+                If LineasAlbaran.Count > 0 Then
+                    Linea.IVA = LineasAlbaran(0).IVA
+                    Linea.Codigo_Iva = LineasAlbaran(0).Codigo_Iva
+                    Linea.Departamento = LineasAlbaran(0).Departamento
+                End If
+                AnyadirLineaDeAlbaran(Linea, Albaran)
+            Else
+                For Each Origen As DsDocumentos.Documentos_LineasRow In LineasAlbaran
+                    Dim Linea As DsDocumentos.Documentos_LineasRow = DirectCast(Lin(1).NewRow, DsDocumentos.Documentos_LineasRow)
+                    CapaUtil.zDatos.CopiaDataRow(Linea, Origen)
+                    Linea.Linea = MyBase.Lineas_MaximoValorEntero(1) + 1
+                    AnyadirLineaDeAlbaran(Linea, Albaran)
+                Next
+            End If
+
+            Cabecera.Numero_Articulos += Albaran.Numero_Articulos
+            Cabecera.Total_Puntos += Albaran.Total_Puntos
+            Cabecera.Total_Puntos_Regalo += Albaran.Total_Puntos_Regalo
+            Albaran.Facturado = True
+            Albaran.Num_Documento_Facturado = Numero
+            Albaran.TPV_Documento_Facturado = Terminal
+            Albaran.Fecha_Documento_Facturado = Cabecera.Fecha
+        Next
+
+        Deshacer_DtoRecargo_Pct_Pactado_Por_Manual(True, True)
+        Cabecera.Pendiente = Cabecera.Total_Con_Propina > 0 AndAlso Cabecera.Total_Con_Propina > kwLimiteAplazarPagoSinCliente
+    End Sub
+
+    Private Sub AnyadirLineaDeAlbaran(ByVal Linea As DsDocumentos.Documentos_LineasRow, ByVal Albaran As DsDocumentos.Documentos_CabeceraRow)
+        Linea.Total_Con_Rec_Dto = Linea.Total_Linea
+        Linea.Total_Con_Rec_Dto_Stock = Linea.Total_Linea
+        Linea.Total_Real_Linea = Linea.Total_Linea
+        Linea.Fecha = Cabecera.Fecha
+        Linea.Turno = Cabecera.Turno
+        Linea.Imprimir_Linea = True
+        Linea.Listar_Informes = False
+        Linea.Num_Albaran = Albaran.Numero
+        Linea.Terminal_Albaran = Albaran.Terminal
+        Linea.Serie_Albaran = Albaran.Serie
+        Linea.Fecha_Albaran = Albaran.Fecha
+        Lin(1).Rows.Add(Linea)
+    End Sub
+
+    ''' <summary>
+    ''' Adds to the invoice the payments already collected on its delivery notes.
+    ''' </summary>
+    Public Sub gxn(ByVal Cobros As DsDocumentos.DtCobrosAlbaranesDataTable)
+        If Lin(8) Is Nothing Then Return
+        For Each Cobro As DsDocumentos.DtCobrosAlbaranesRow In Cobros
+            MovimientoPago(Cobro.Forma_Pago, Cobro.Importe_Pago, Cobro.Fecha_Pago, Cobro.TPV_Pago, False, True, "", EstadosCobros.Realizado, Cabecera.Empleado_Cierre, 0, 0, "", TicketStatus.Open)
+        Next
+        Cabecera.Pendiente = Cabecera.Total_Con_Propina > 0 AndAlso Cabecera.Total_Con_Propina > kwLimiteAplazarPagoSinCliente
+    End Sub
+
+    ''' <summary>
+    ''' Marks this document as credited and saves it.
+    ''' </summary>
+    Public Sub ActualizarDocumentoAbonado()
+        Cabecera.Abonado = True
+        Grabar(False, True, True, True)
+    End Sub
+
+    ''' <summary>
+    ''' Ends the editing of a saved document: its lock is released.
+    ''' </summary>
+    Public Sub Cerrar()
+        Desbloquear()
+    End Sub
+
+    ''' <summary>
+    ''' The serial numbers sold in the document that are numbers, in Lista. False when there is none.
+    ''' </summary>
+    Public Function ObtenerNumerosSerie(ByRef Lista As List(Of Decimal)) As Boolean
+        If Lista Is Nothing Then Lista = New List(Of Decimal)
+        If Lin(6) Is Nothing Then Return False
+        For Each Lote As DsDocumentos.Documentos_LotesNSerieRow In Lin(6).Select()
+            Dim Valor As Decimal
+            If Lote.N_Serie.Trim() <> "" AndAlso Decimal.TryParse(Lote.N_Serie.Trim(), Valor) Then Lista.Add(Valor)
+        Next
+        Return Lista.Count > 0
+    End Function
+
+    ''' <summary>
+    ''' Adds one payment row to Lin(8) and returns it.
+    ''' </summary>
+    Private Function MovimientoPago(ByVal FormaPago As Decimal, ByVal Importe As Decimal, ByVal Fecha As Date, ByVal Terminal As Decimal,
+                                    ByVal Aplazado As Boolean, ByVal CobroRemesa As Boolean, ByVal IdPago As String, ByVal Estado As EstadosCobros,
+                                    ByVal Empleado As Decimal, ByVal Entregado As Decimal, ByVal Cambio As Decimal, ByVal MetaInfo As String,
+                                    ByVal Origen As TicketStatus) As DsDocumentos.Documentos_PagosRow
+        Dim Pago As DsDocumentos.Documentos_PagosRow = DirectCast(Lin(8).NewRow, DsDocumentos.Documentos_PagosRow)
+        With Pago
+            .Linea = MyBase.Lineas_MaximoValorEntero(8) + 1
+            .Forma_Pago = FormaPago
+            .Importe_Pago = Importe
+            .Fecha_Pago = Fecha
+            .TPV_Pago = Terminal
+            .Pago_Aplazado = Aplazado
+            .Cobro_De_Remesa_Pago = CobroRemesa
+            .IdPago = IdPago
+            .Estado = Estado
+            .Empleado = Empleado
+            .Entregado = Entregado
+            .Cambio = Cambio
+            .MetaInfo = MetaInfo
+            .Origen = Origen
+            .Devolucion = If(Importe < 0, 1, 0)
+        End With
+        Lin(8).Rows.Add(Pago)
+        Return Pago
+    End Function
+
+    ''' <summary>
+    ''' Drops the payments copied from the credited document, so the credit note starts unpaid.
+    ''' </summary>
+    Private Sub ArchivarPagosAbono()
+        For Each Pago As DataRow In Lin(8).Select()
+            Pago.Delete()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Copies the supplements of order line LineaComanda that hang from LineaDesglose (0 the line
+    ''' itself) to Lin(4) under document line Documento (sub-line LineaDocumento), and adds their
+    ''' cost to CostePMC and CosteUPC.
+    ''' </summary>
+    Private Sub ObtenerSuplementoPorLinea(ByVal Documento As DsDocumentos.Documentos_LineasRow, ByVal LineaComanda As Decimal, ByVal LineaDocumento As Decimal,
+                                          ByVal LineaDesglose As Decimal, ByVal TipoDesglose As ModTiposTpv.TiposDesgloseComandas,
+                                          ByRef CostePMC As Decimal, ByRef CosteUPC As Decimal)
+        If Comanda.Lin(4) Is Nothing OrElse Lin(4) Is Nothing Then Return
+
+        Dim Filtro As String = String.Format("Linea_Comandas = {0} AND Tipo_Desglose = {1} AND Linea_Desglose = {2}", zSQL.Numero(LineaComanda), CInt(TipoDesglose), zSQL.Numero(LineaDesglose))
+        For Each S As DsComandas.Comandas_SuplementosRow In Comanda.Lin(4).Select(Filtro, "Linea ASC")
+            Dim Sup As DsDocumentos.Documentos_SuplementosRow = DirectCast(Lin(4).NewRow, DsDocumentos.Documentos_SuplementosRow)
+            With Sup
+                .Linea_Documentos = Documento.Linea
+                .Linea = MyBase.Lineas_MaximoValorEntero(4) + 1
+                .Linea_Desglose = LineaDocumento
+                .Fecha = Cabecera.Fecha
+                .PLU = S.PLU
+                .Descripcion = If(S.Descripcion_Ticket.Trim() <> "", S.Descripcion_Ticket, S.Descripcion)
+                .Unidades = S.Unidades
+                .Precio = S.Precio
+                .Total_Linea = S.Total_Linea
+                .Total_Con_Rec_Dto = S.Total_Linea
+                .Total_Real_Linea = S.Total_Linea
+                .IVA = S.IVA
+                .IVA_Incluido = Cabecera.IVA_Incluido
+                .Departamento = S.Departamento
+                .Departamento_Principal = S.Departamento_Principal
+                .Personal = S.Personal
+                .Regalo = S.Regalo
+                .Invitacion = S.Invitacion
+                .Turno = Documento.Turno
+                .Precio_Teorico_Venta = S.Precio_Teorico_Venta
+                .PMC = S.PMC
+                .UPC = S.UPC
+                .Num_Proporcion = S.Numero_Proporcion
+                .Uds_Proporcion = S.Uds_Proporcion
+                .PLU_Descontar_Proporcion = S.PLU_Descontar_Proporcion
+                .Suplemento_De_Menu = S.Suplemento_De_Menu
+                .Puntos_Regalo = S.Puntos_Regalo
+                .Tipo_Vip = S.Tipo_Vip
+                .PLU_Principal = Documento.PLU
+                .PLU_Mitad2 = Documento.PLU_Aux_Combinado
+                .GUID_Item = S.GUID_Item
+                .Tipo_Opcion_Idioma = If(S.Descripcion_Modificada, 1, 0)
+            End With
+            Lin(4).Rows.Add(Sup)
+
+            CostePMC += Math.Abs(S.Unidades) * S.PMC
+            CosteUPC += Math.Abs(S.Unidades) * S.UPC
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' A discount or surcharge given as an amount keeps that amount and loses the agreed
+    ''' percentage; one given as a percentage is worked out again from the lines. The header totals
+    ''' and the tax breakdown are then rebuilt from the lines.
+    ''' </summary>
+    Private Sub Deshacer_DtoRecargo_Pct_Pactado_Por_Manual(ByVal RecargoDePct As Boolean, ByVal DtoDePct As Boolean)
+        Dim TotalLineas As Decimal = 0
+        For Each L As DsDocumentos.Documentos_LineasRow In Lin(1).Select()
+            TotalLineas += L.Total_Linea
+        Next
+
+        With Cabecera
+            .Total_Lineas = TotalLineas
+            .Dto_Base = TotalLineas
+            If DtoDePct Then
+                .Dto_Importe = FPrecioParaTotal(TotalLineas * .Dto_Pct / 100)
+            Else
+                .Dto_Pct = 0
+            End If
+            .Recargo_Base = TotalLineas - .Dto_Importe
+            If RecargoDePct Then
+                .Recargo_Importe = FPrecioParaTotal(.Recargo_Base * .Recargo_Pct / 100)
+            Else
+                .Recargo_Pct = 0
+            End If
+
+            Dim Dinero As New zClsDinero()
+            For Each L As DsDocumentos.Documentos_LineasRow In Lin(1).Select()
+                Dinero.SumarDinero(New zClsDineroUnitario(L.Total_Linea, L.Codigo_Iva, L.IVA, .IVA_Incluido))
+            Next
+            If .Recargo_Importe - .Dto_Importe <> 0 AndAlso Dinero.NumeroIvas > 0 Then
+                Dinero.SumarDinero(.Recargo_Importe - .Dto_Importe)
+            End If
+            Dinero.OrdenarPorIva()
+
+            Dim Codigos() As Decimal = {0, 0, 0, 0, 0}
+            Dim Ivas() As Decimal = {0, 0, 0, 0, 0}
+            Dim Bases() As Decimal = {0, 0, 0, 0, 0}
+            Dim Cuotas() As Decimal = {0, 0, 0, 0, 0}
+            For i As Integer = 0 To Dinero.NumeroIvas - 1
+                ' More than five rates are added to the fifth slot.
+                Dim k As Integer = Math.Min(i, 4)
+                Codigos(k) = Dinero.Desglose(i).CodigoIva
+                Ivas(k) = Dinero.Desglose(i).Iva
+                Bases(k) += FPrecioParaTotal(Dinero.Desglose(i).ValorBase)
+                Cuotas(k) += FPrecioParaTotal(Dinero.Desglose(i).ValorIva)
+            Next
+            .Codigo_IVA1 = Codigos(0) : .IVA1 = Ivas(0) : .Base1 = Bases(0) : .Importe_IVA1 = Cuotas(0)
+            .Codigo_IVA2 = Codigos(1) : .IVA2 = Ivas(1) : .Base2 = Bases(1) : .Importe_IVA2 = Cuotas(1)
+            .Codigo_IVA3 = Codigos(2) : .IVA3 = Ivas(2) : .Base3 = Bases(2) : .Importe_IVA3 = Cuotas(2)
+            .Codigo_IVA4 = Codigos(3) : .IVA4 = Ivas(3) : .Base4 = Bases(3) : .Importe_IVA4 = Cuotas(3)
+            .Codigo_IVA5 = Codigos(4) : .IVA5 = Ivas(4) : .Base5 = Bases(4) : .Importe_IVA5 = Cuotas(4)
+
+            .Total_Documento = Bases.Sum() + Cuotas.Sum()
+            .Total_Con_Propina = .Total_Documento + .Propina
+        End With
+    End Sub
+
+    ''' <summary>
+    ''' Spreads the header discount and surcharge over the lines in proportion to their totals, so
+    ''' that the lines add up to the document; the rounding rest goes to the largest line.
+    ''' </summary>
+    Private Sub ComprobarPrecios()
+        Dim Ajuste As Decimal = Cabecera.Recargo_Importe - Cabecera.Dto_Importe
+        Dim Lineas() As DataRow = Lin(1).Select()
+        If Lineas.Length = 0 OrElse Cabecera.Total_Lineas = 0 Then Return
+
+        Dim Repartido As Decimal = 0
+        Dim Mayor As DsDocumentos.Documentos_LineasRow = Nothing
+        For Each L As DsDocumentos.Documentos_LineasRow In Lineas
+            Dim Parte As Decimal = FPrecioParaTotal(Ajuste * L.Total_Linea / Cabecera.Total_Lineas)
+            L.Total_Con_Rec_Dto = L.Total_Linea + Parte
+            L.Total_Con_Rec_Dto_Stock = L.Total_Con_Rec_Dto
+            L.Total_Real_Linea = L.Total_Con_Rec_Dto
+            Repartido += Parte
+            If Mayor Is Nothing OrElse Math.Abs(L.Total_Linea) > Math.Abs(Mayor.Total_Linea) Then Mayor = L
+        Next
+        If Repartido <> Ajuste Then
+            Mayor.Total_Con_Rec_Dto += Ajuste - Repartido
+            Mayor.Total_Con_Rec_Dto_Stock = Mayor.Total_Con_Rec_Dto
+            Mayor.Total_Real_Linea = Mayor.Total_Con_Rec_Dto
+        End If
+
+        For Each L As DsDocumentos.Documentos_LineasRow In Lineas
+            Dim Dinero As New zClsDinero(CType(5, TipoRedondeo))
+            Dinero.Asignar(L.Total_Real_Linea, L.IVA, L.IVA_Incluido, 0)
+            L.Base = Dinero.ValorBase()
+            L.Importe_IVA = Dinero.ValorIva()
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reserves the number of the next document of Serie, or Numero when it is given, so that no
+    ''' other sale of this process takes it before the document is saved.
+    ''' </summary>
+    Public Shared Sub ReservarNumero(ByVal Serie As String, ByRef Numero As Decimal)
+        SyncLock NumerosReservados
+            Dim Reservados As SortedSet(Of Decimal) = Nothing
+            If Not NumerosReservados.TryGetValue(Serie, Reservados) Then
+                Reservados = New SortedSet(Of Decimal)
+                NumerosReservados.Add(Serie, Reservados)
+            End If
+            If Numero <= 0 Then
+                Dim Ultimo As Decimal = 0
+                ObtenerUltimoNumero(Serie, Ultimo, Nothing)
+                Dim Series As New FiscalRegistry(False)
+                If Series.Leer(Serie) AndAlso Not Series.RowSerie.IsNull("Contador_Documentos") Then
+                    Ultimo = Math.Max(Ultimo, Series.RowSerie.Contador_Documentos)
+                End If
+                If Reservados.Count > 0 Then Ultimo = Math.Max(Ultimo, Reservados.Max)
+                Numero = Ultimo + 1
+            End If
+            Reservados.Add(Numero)
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Gives back the reserved numbers from Desde to Hasta of every series.
+    ''' </summary>
+    Public Shared Sub LiberarRango(ByVal Desde As Decimal, ByVal Hasta As Decimal)
+        SyncLock NumerosReservados
+            For Each Reservados As SortedSet(Of Decimal) In NumerosReservados.Values
+                Reservados.RemoveWhere(Function(n) n >= Desde AndAlso n <= Hasta)
+            Next
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' Gives back one reserved number of Serie.
+    ''' </summary>
+    Public Shared Sub LiberarNumero(ByVal Serie As String, ByVal Numero As Decimal)
+        SyncLock NumerosReservados
+            Dim Reservados As SortedSet(Of Decimal) = Nothing
+            If NumerosReservados.TryGetValue(Serie, Reservados) Then Reservados.Remove(Numero)
+        End SyncLock
+    End Sub
+
+    ''' <summary>
+    ''' The number of this saved document is taken for good: the reservation ends and the series
+    ''' counter moves up to it.
+    ''' </summary>
+    Public Sub ConfirmNumber()
+        LiberarNumero(Cabecera.Serie, Cabecera.Numero)
+        FiscalRegistry.vri(Cabecera.Serie, Cabecera.Numero, "", True)
+    End Sub
+
+    ''' <summary>
+    ''' The highest number saved in Serie and the date of that document (0 and the minimum date
+    ''' when the series has no document).
+    ''' </summary>
+    Public Shared Sub ObtenerUltimoNumero(ByVal Serie As String, ByRef Numero As Decimal, ByRef Fecha As Date)
+        Dim Tabla As New DsDocumentos.Documentos_CabeceraDataTable
+        Dim Ta As New zTableAdapter
+        Ta.FillConParametros(Tabla, "TOP 1 *", "Documentos_Cabecera", "Serie = @Serie",
+                             New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Serie)}, "Numero DESC", True)
+        If Tabla.Count = 0 Then
+            Numero = 0
+            Fecha = zSQL.FechaMinima
+        Else
+            Numero = Tabla(0).Numero
+            Fecha = Tabla(0).Fecha
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The date of the latest document of Serie, the minimum date when it has none.
+    ''' </summary>
+    Public Shared Function ObtenerFechaUltimaFactura(ByVal Serie As String) As Date
+        Dim Ta As New zTableAdapter
+        Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT MAX(Fecha) FROM Documentos_Cabecera WHERE Serie = @Serie",
+                                                               New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Serie)})
+        If Valor Is Nothing OrElse IsDBNull(Valor) Then Return zSQL.FechaMinima
+        Return CDate(Valor)
+    End Function
+
+    ''' <summary>
+    ''' The number of the invoice in which the document of Serie and Numero was invoiced, 0 when it
+    ''' has not been invoiced.
+    ''' </summary>
+    Public Shared Function ObtenerNumeroDocumentoGS(ByVal Serie As String, ByVal Numero As Decimal) As Decimal
+        Dim Ta As New zTableAdapter
+        Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT Num_Documento_Facturado FROM Documentos_Cabecera WHERE Serie = @Serie AND Numero = @Numero",
+                                                               New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Serie), New SqlClient.SqlParameter("@Numero", Numero)})
+        If Valor Is Nothing OrElse IsDBNull(Valor) Then Return 0
+        Return CDec(Valor)
+    End Function
+#End Region
+
+#Region "IDocumentoFiscalNativo"
+    Public Property VendedorNIF As String Implements IDocumentoFiscalNativo.VendedorNIF
+        Get
+            Return Cabecera.VendedorNIF
+        End Get
+        Set(value As String)
+            Cabecera.VendedorNIF = value
+        End Set
+    End Property
+
+    Public Sub AsignaResultadoFirma(sQR As String, sIdentificativo As String, sIdentificativoSub1 As String, sIdentificativoSub2 As String) Implements IDocumentoFiscalNativo.AsignaResultadoFirma
+        Cabecera.ControlFiscalQR = sQR
+        Cabecera.ControlFiscalIdentificativo = sIdentificativo
+        Cabecera.ControlFiscalIdentificativo1 = sIdentificativoSub1
+        Cabecera.ControlFiscalIdentificativo2 = sIdentificativoSub2
+    End Sub
+
+    Public Function TerminalDeFactura() As Integer Implements IDocumentoFiscalNativo.TerminalDeFactura
+        Return CInt(Cabecera.Terminal)
+    End Function
+
+    Public Function SerieDeFactura() As String Implements IDocumentoFiscalNativo.SerieDeFactura
+        Return Cabecera.Serie
+    End Function
+
+    Public Sub GrabarCorreccion() Implements IDocumentoFiscalNativo.GrabarCorreccion
+        Grabar(False, True, True, True)
+    End Sub
+
+    ''' <summary>
+    ''' The sale as the fiscal control sends it: the customer when it is identified, the header and
+    ''' one line per document line; InfoFraRectificada is the DocumentFlags of a corrected document.
+    ''' </summary>
+    Public Function ObtenerFacturaInfo(InfoGlobal As InfoGlobalControlFiscal, InfoFraRectificada As Object, Optional EsChequeo As Boolean = False, Optional RecargarInfoCliente As Boolean = False) As FacturaInfo Implements IDocumentoFiscalNativo.ObtenerFacturaInfo
+        Dim Info As New FacturaInfo
+        Dim ConCliente As Boolean = Cabecera.TipoDocumento_Cliente > 0 AndAlso Cabecera.CIF_Cliente.Trim() <> ""
+        Dim Rectificada As DocumentFlags = TryCast(InfoFraRectificada, DocumentFlags)
+
+        If Rectificada IsNot Nothing Then
+            Info.TipoDocumento = If(ConCliente, EnumeracionesFiscales.TipoDocumentoEmitir.RectificativaFactura, EnumeracionesFiscales.TipoDocumentoEmitir.RectificativaFacturaSimplificada)
+            Info.FacturaRectificada_Serie = Rectificada.hag
+            Info.FacturaRectificada_Numero = Rectificada.hah.ToString("0")
+            Info.FacturaRectificada_Fecha = Rectificada.hak
+            Info.FacturaRectificada_Base = Rectificada.han
+            Info.FacturaRectificada_CuotaIVA = Rectificada.hao
+            Info.FacturaRectificada_CuotaRE = Rectificada.hap
+            Info.FacturaRectificada_ImporteTotal = Rectificada.haq
+        Else
+            Info.TipoDocumento = If(ConCliente, EnumeracionesFiscales.TipoDocumentoEmitir.Factura, EnumeracionesFiscales.TipoDocumentoEmitir.FacturaSimplificada)
+        End If
+
+        If ConCliente Then
+            Info.Destinatario_Identificador.AsignarDesdeTipoDocumento_Cliente(Cabecera.CIF_Cliente, Cabecera.TipoDocumento_Cliente, Cabecera.PaisResidencia_Cliente)
+            Info.Destinatario_Descripcion = If(Cabecera.Nombre_Fiscal_Largo.Trim() <> "", Cabecera.Nombre_Fiscal_Largo, Cabecera.Nombre_Cliente)
+            Info.Destinatario_CodigoPostal = Cabecera.CP_Cliente
+            Info.Destinatario_Direccion = Cabecera.Direccion_Cliente
+        End If
+
+        Info.CabeceraFactura_Serie = Cabecera.Serie
+        Info.CabeceraFactura_Numero = Cabecera.Numero.ToString("0")
+        Info.CabeceraFactura_Terminal = Cabecera.Terminal.ToString("0")
+        Info.CabeceraFactura_FechaHora = Cabecera.Hora_Cierre
+        Info.CabeceraFactura_FechaOperacion = Cabecera.Fecha
+        Info.CabeceraFactura_Descripcion = Cabecera.Numero_Documento
+        Info.CabeceraFactura_ImporteTotal = Cabecera.Total_Documento
+        Info.ControlarDesajusteLineas = True
+
+        For Each L As DsDocumentos.Documentos_LineasRow In Lin(1).Select()
+            Dim Dinero As New zClsDinero()
+            Dinero.Asignar(L.Total_Real_Linea, L.IVA, L.IVA_Incluido, 0)
+            Dim Base As Decimal = Dinero.ValorBase()
+            Dim Unitario As Decimal = If(L.Unidades <> 0, Base / L.Unidades, 0)
+            Info.Lineas.Add(New FacturaInfo_Linea(L.Descripcion, L.Unidades, Dinero.ValorConIva(), Base, L.IVA, Unitario,
+                                                  EnumeracionesFiscales.TipoItemLinea.Producto, CType(L.ExencionIVA, EnumeracionesFiscales.TipoOperacionIVA),
+                                                  Dinero.ValorIva(), 0D, 0D, 0D, L.Departamento))
+        Next
+        Return Info
+    End Function
+#End Region
 
 #Region "Consultas"
     ''' <summary>

@@ -56,8 +56,97 @@ Partial Public Class FiscalRegistry
         SUS = 6
         ABON = 7
         DEVO = 8
+        ''' <summary>
+        ''' Delivery notes passed on to another management program.
+        ''' </summary>
+        AlbaranExterno = 9
 
     End Enum
+
+    ''' <summary>
+    ''' The row of Serie as stored, Nothing when the series does not exist.
+    ''' </summary>
+    Public Shared Function LeerSerieFiltrada(ByVal Serie As String) As DsSeriesTpv.SeriesTpvRow
+        Dim Series As New FiscalRegistry(False)
+        If Not Series.Leer(Serie) Then Return Nothing
+        Return Series.RowSerie
+    End Function
+
+    ''' <summary>
+    ''' The document type of Serie (LIQ when the series does not exist).
+    ''' </summary>
+    Public Shared Function bkhs(ByVal Serie As String) As DocumentKind
+        Dim Fila As DsSeriesTpv.SeriesTpvRow = LeerSerieFiltrada(Serie)
+        If Fila Is Nothing OrElse Fila.IsNull("Tipo_Documento") Then Return DocumentKind.LIQ
+        Return CType(Convert.ToInt32(Fila.Tipo_Documento), DocumentKind)
+    End Function
+
+    ''' <summary>
+    ''' The description of Serie, "" when it does not exist.
+    ''' </summary>
+    Public Shared Function DescripcionSerie(ByVal Serie As String) As String
+        Dim Fila As DsSeriesTpv.SeriesTpvRow = LeerSerieFiltrada(Serie)
+        If Fila Is Nothing OrElse Fila.IsNull("Descripcion") Then Return ""
+        Return Fila.Descripcion.Trim()
+    End Function
+
+    ''' <summary>
+    ''' The short description of Serie, "" when it does not exist.
+    ''' </summary>
+    Public Shared Function GetAliasSerie(ByVal Serie As String) As String
+        Dim Fila As DsSeriesTpv.SeriesTpvRow = LeerSerieFiltrada(Serie)
+        If Fila Is Nothing OrElse Fila.IsNull("Descripcion_Abreviada") Then Return ""
+        Return Fila.Descripcion_Abreviada.Trim()
+    End Function
+
+    ''' <summary>
+    ''' The highest number a document of Serie can take (Agrupados: a grouped ticket): the numbers
+    ''' are stored with eight digits.
+    ''' </summary>
+    Public Shared Function ObtenerNumeroMaximo(ByVal Serie As String, ByVal Agrupados As Boolean) As Decimal
+        Return 99999999D
+    End Function
+
+    ''' <summary>
+    ''' Records Numero as the last number used in Serie (its document counter, or the grouped
+    ''' tickets counter when Documentos is False). The counter never goes back. False,
+    ''' with Mensaje, when the series does not exist or cannot be saved.
+    ''' </summary>
+    Public Shared Function vri(ByVal Serie As String, ByVal Numero As Decimal, ByRef Mensaje As String, ByVal Documentos As Boolean) As Boolean
+        Dim Series As New FiscalRegistry(False)
+        If Not Series.Leer(Serie) Then
+            Mensaje = String.Format(Traduc(21869) & " ({0})", Serie)
+            Return False
+        End If
+        If Documentos Then
+            If Series.RowSerie.IsNull("Contador_Documentos") OrElse Series.RowSerie.Contador_Documentos < Numero Then Series.RowSerie.Contador_Documentos = Numero
+        Else
+            If Series.RowSerie.IsNull("Contador_TicketsAgrupados") OrElse Series.RowSerie.Contador_TicketsAgrupados < Numero Then Series.RowSerie.Contador_TicketsAgrupados = Numero
+        End If
+        If Not Series.Grabar() Then
+            Mensaje = Series.RapportErroresMantenimiento()
+            Return False
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' Series codes beginning with # are kept for the demo series of the terminal.
+    ''' </summary>
+    Private Shared Function Serie_Incorrecta(ByVal Serie As String) As Boolean
+        Return Serie.Trim().StartsWith("#")
+    End Function
+
+    ''' <summary>
+    ''' True when a terminal uses Serie for its delivery notes.
+    ''' </summary>
+    Private Shared Function Serie_Albaranes(ByVal Serie As String) As Boolean
+        Dim Ta As New zTableAdapter
+        Dim Valor As Object = Ta.EjecutarEscalarConParametros("SELECT COUNT(*) FROM TerminalesSeries WHERE Serie = @Serie AND TipoMovimiento = @Tipo",
+                                                               New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Serie", Serie),
+                                                                                                          New SqlClient.SqlParameter("@Tipo", CInt(ModTiposTpv.TipoSerieEnTerminal.Albaranes))})
+        Return Valor IsNot Nothing AndAlso Not IsDBNull(Valor) AndAlso CInt(Valor) > 0
+    End Function
 
     ''' <summary>
     ''' Checks the edited header column first. Then, for every column, it runs the design checks

@@ -29,6 +29,11 @@ Public Interface IPaymentContext
         Cash = 0
         Card = 1
         Other = 2
+        ''' <summary>
+        ''' Methods that only take sales (positive amounts) or only refunds (negative amounts).
+        ''' </summary>
+        Ticket = 3
+        Abono = 4
     End Enum
 
 End Interface

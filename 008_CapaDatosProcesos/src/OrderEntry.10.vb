@@ -134,7 +134,7 @@ Partial Public Class OrderEntry
                         MessageBoxError(Traducs.Traducs.Traduc(9320), False, False)
                         Return
                     End If
-                    If document.Cabecera.Total_Con_Propina > document.bbca Then
+                    If document.Cabecera.Total_Con_Propina > document.ImporteCobrado Then
                         MessageBoxError(Traducs.Traducs.Traduc(9321), False, False)
                         Return
                     End If
@@ -457,7 +457,7 @@ Partial Public Class OrderEntry
                                 End If
                                 TicketPrinter.agzx(creditNote.Cabecera.Tipo, creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Cambio)
                                 If printCopy Then
-                                    creditNote.gwp()
+                                    creditNote.ConfirmNumber()
                                 End If
                                 DocumentLedger.ppc(creditNote)
                                 Dim creditType As CapaUtil.ModTiposTpv.TiposDocumento = CType(CInt(creditNote.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)

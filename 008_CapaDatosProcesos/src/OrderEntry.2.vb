@@ -390,7 +390,7 @@ Partial Public Class OrderEntry
 
         Dim pDistribuidorPagos As New PaymentDistributor(CrearPagos(purd, pMensajesAuxiliaresCruzado, esAbonar, eTipoDocumentoSerie, pNumeroDocumento,
                                                                    pSerieFacturaAPagos, CajaActiva, pVarios, pVariablesAuxiliaresCalendar.IsFiscal,
-                                                                   Nothing, TicketStatus.Ninguno))
+                                                                   Nothing, TicketStatus.Open))
         Dim pDetalleTotales As ReportTotals.ReportTotalsDetail = ObtenerTotalesInforme(True)
         Dim pImporteAux1 As Decimal = 0
         Dim pImporteAux2 As Decimal = 0
@@ -522,7 +522,7 @@ Partial Public Class OrderEntry
             End If
         Else
             ' A handheld with no payment methods cannot show the payment screen.
-            If Not pPagoDirecto AndAlso IsHandy AndAlso pDistribuidorPagos.Context.FormasPago.Select().Length = 0 Then
+            If Not pPagoDirecto AndAlso IsHandy AndAlso pDistribuidorPagos.Context.PaymentMethods.Select().Length = 0 Then
                 MessageBoxError(Traducs.Traducs.Traduc(9869), False, False)
                 DeshacerTotalizacion(purd)
                 Return False
@@ -1030,7 +1030,7 @@ Partial Public Class OrderEntry
                 pVariablesAuxiliaresCalendar.DocumentNumber = pSerieFactura2
                 pVariablesAuxiliaresCalendar.DocumentSeries = pComandaSerie.Item1
                 pVariablesAuxiliaresCalendar.IsReadOnly = pDistribuidorPagos.PagoEnDivisa()
-                Dim pErrorGrabar As String = pDocumento.Grabar(pVariablesAuxiliaresCalendar, pComandaSerie.Item2, TerminalNumber, pComandaSerie.Item1, pNumero,
+                Dim pErrorGrabar As String = pDocumento.CreateDocument(pVariablesAuxiliaresCalendar, pComandaSerie.Item2, TerminalNumber, pComandaSerie.Item1, pNumero,
                                                                _sessionDate, TerminalId, pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, CajaActiva.Codigo,
                                                                pImporteAux1, pImporteAux2, pImporteAux3)
                 ' ComprobarNumero adds a second message when the number itself is inconsistent.

@@ -45,7 +45,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If documento.Cabecera.Total_Con_Propina > documento.bbca Then
+        If documento.Cabecera.Total_Con_Propina > documento.ImporteCobrado Then
             MessageBoxError(Traduc(9321), False, False)
             Return False
         End If
@@ -338,7 +338,7 @@ Partial Public Class OrderEntry
         End If
 
         ' This is reached only after a successful save.
-        documento.gwq()
+        documento.ActualizarDocumentoAbonado()
 
         If listaSeries.Count > 0 Then
             SerialNumberRegistry.qit(listaSeries)
@@ -355,7 +355,7 @@ Partial Public Class OrderEntry
         TicketPrinter.agzx(abono.Cabecera.Tipo, abono.Cabecera.Total_Con_Propina, abono.Cabecera.Cambio)
 
         If PresupuestoSeriado Then
-            abono.gwp()
+            abono.ConfirmNumber()
         End If
 
         DocumentLedger.ppc(abono)
@@ -442,7 +442,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        If documento.Cabecera.Total_Con_Propina > documento.bbca Then
+        If documento.Cabecera.Total_Con_Propina > documento.ImporteCobrado Then
             MessageBoxError(Traduc(9408), False, False)
             Return False
         End If
@@ -551,7 +551,7 @@ Partial Public Class OrderEntry
             Return False
         End If
 
-        cabeceraNueva.TipAmount = distribuidor.bccj
+        cabeceraNueva.TipAmount = distribuidor.ImporteEntregado
         cabeceraNueva.ChangeAmount = distribuidor.DueAmount
         cabeceraNueva.ServiceCharge = distribuidor.MinimumAmount
         cabeceraNueva.RoundingAmount = distribuidor.MaximumAmount
@@ -565,7 +565,7 @@ Partial Public Class OrderEntry
             puntosAnteriores = AmountToPoints(cabeceraOriginal.SurchargeAmount)
         End If
 
-        cabeceraNueva.IsReadOnly = distribuidor.mbl()
+        cabeceraNueva.IsReadOnly = distribuidor.PagoEnDivisa()
 
         documento.gwk(cabeceraNueva, copia, impEntregado, impCambio, origenPuntos)
 
@@ -652,7 +652,7 @@ Partial Public Class OrderEntry
         ' applied. A room charge error is shown as a notice and does not stop the method.
         documento.Grabar(False, True, True, True)
 
-        Dim errorHabitacion As String = ChargeRoom(documento, documento.Cabecera.Num_Habitacion_Hotel, distribuidor.mbi())
+        Dim errorHabitacion As String = ChargeRoom(documento, documento.Cabecera.Num_Habitacion_Hotel, distribuidor.PagosHabitacion())
         If errorHabitacion <> "" Then
             ShowNotice(errorHabitacion, False)
         End If

@@ -32,11 +32,295 @@ Partial Public Class PaymentDistributor
         Return _pendiente
     End Function
 
+    ''' <summary>
+    ''' The part of the sale paid with points.
+    ''' </summary>
     Public ReadOnly Property ChangeDue As Decimal
+        Get
+            Dim Importe As Decimal = 0
+            For Each Linea As PaymentLine In _lineas
+                Dim Forma As IPaymentContext = FindPaymentForm(Linea.Amount)
+                If Forma IsNot Nothing AndAlso Forma.SpecialType = CapaUtil.ModTiposTpv.TiposFPEspeciales.PagoConPuntos Then Importe += Linea.Discount
+            Next
+            Return Importe
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' The payment lines taken so far, in the order they were applied.
+    ''' </summary>
+    Private ReadOnly _lineas As New List(Of PaymentLine)
+    Private _entregado As Decimal
+
+    ''' <summary>
+    ''' A distribution of the sale described by Contexto: its total, what it already has paid
+    ''' (Balance), and the terminal's payment methods, each one as an IPaymentContext.
+    ''' </summary>
+    Public Sub New(ByVal Contexto As PaymentRequest)
+        Context = Contexto
+        _formasPago = New Dictionary(Of Decimal, IPaymentContext)
+        If Contexto.PaymentMethods IsNot Nothing Then
+            For Each Forma As CapaDatos.DsParametrosTpv.FormasDePagoRow In Contexto.PaymentMethods
+                If Not _formasPago.ContainsKey(Forma.Codigo) Then _formasPago.Add(Forma.Codigo, New CashPayment(Forma, Contexto._dialogs))
+            Next
+        End If
+        _total = Contexto.Total
+        _pagado = Contexto.Balance
+        _pendiente = _total - _pagado
+        _inicializado = True
+    End Sub
+
+    ''' <summary>
+    ''' What was handed over and the change given (both can be set by the caller once the payments
+    ''' are confirmed).
+    ''' </summary>
+    Public Property ImporteEntregado As Decimal
+        Get
+            Return _entregado
+        End Get
+        Set(value As Decimal)
+            _entregado = value
+        End Set
+    End Property
+
+    Public Property DueAmount As Decimal
         Get
             Return _cambio
         End Get
+        Set(value As Decimal)
+            _cambio = value
+        End Set
     End Property
+
+    ''' <summary>
+    ''' The amount handed over and the change in foreign currency, for payments in a method with
+    ''' its own currency.
+    ''' </summary>
+    Public ReadOnly Property MinimumAmount As Decimal
+        Get
+            Dim Importe As Decimal = 0
+            For Each Linea As PaymentLine In _lineas
+                Dim Cambio As Decimal = CambioDivisa(Linea.Amount)
+                If Cambio <> 0 Then Importe += CapaUtil.zDecimales.FPrecioParaTotal(If(Linea.Total <> 0, Linea.Total, Linea.Discount) / Cambio)
+            Next
+            Return Importe
+        End Get
+    End Property
+
+    Public ReadOnly Property MaximumAmount As Decimal
+        Get
+            Dim Importe As Decimal = 0
+            For Each Linea As PaymentLine In _lineas
+                Dim Cambio As Decimal = CambioDivisa(Linea.Amount)
+                If Cambio <> 0 Then Importe += CapaUtil.zDecimales.FPrecioParaTotal(Linea.Change / Cambio)
+            Next
+            Return Importe
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' True when part of the sale was paid in foreign currency.
+    ''' </summary>
+    Public Function PagoEnDivisa() As Boolean
+        For Each Linea As PaymentLine In _lineas
+            If CambioDivisa(Linea.Amount) <> 0 Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The euros one unit of the payment method's currency is worth, 0 for a method without one.
+    ''' </summary>
+    Private Function CambioDivisa(ByVal FormaPago As Decimal) As Decimal
+        If Context.PaymentMethods Is Nothing Then Return 0
+        Dim Fila As CapaDatos.DsParametrosTpv.FormasDePagoRow = Context.PaymentMethods.FindByCodigo(FormaPago)
+        If Fila Is Nothing OrElse Fila.IsNull("Activar_Divisa_Gibraltar") OrElse Not CBool(Fila("Activar_Divisa_Gibraltar")) Then Return 0
+        If Fila.IsNull("UnaLibra_x_Euros_Gibraltar") Then Return 0
+        Return CDec(Fila("UnaLibra_x_Euros_Gibraltar"))
+    End Function
+
+    ''' <summary>
+    ''' The payment lines of methods charged to a hotel room, for the room charge.
+    ''' </summary>
+    Public Function PagosHabitacion() As List(Of PaymentLine)
+        Return _lineas.FindAll(Function(l) HasType(l, CapaUtil.ModTiposTpv.TiposFPEspeciales.TraspasoHotel))
+    End Function
+
+    Public Function HayPagosTarjeta() As Boolean
+        Return _lineas.Exists(Function(l) HasType(l, CapaUtil.ModTiposTpv.TiposFPEspeciales.PasarelaDePago) OrElse HasType(l, CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaManual) OrElse HasType(l, CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaExterna))
+    End Function
+
+    Public Function HayPagosCredito() As Boolean
+        Return _lineas.Exists(Function(l) HasType(l, CapaUtil.ModTiposTpv.TiposFPEspeciales.PagoDiferido) OrElse HasType(l, CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaPrepago))
+    End Function
+
+    Private Function HasType(ByVal Linea As PaymentLine, ByVal Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales) As Boolean
+        Dim Forma As IPaymentContext = FindPaymentForm(Linea.Amount)
+        Return Forma IsNot Nothing AndAlso Forma.SpecialType = Tipo
+    End Function
+
+    ''' <summary>
+    ''' The series the payment methods send the sale to: the series the terminal sets for the
+    ''' payment slot (1 to 10) of the first method paid that has one, "" when none does.
+    ''' </summary>
+    Public Function ObtenerSeriePagos() As String
+        If Context._ticket Is Nothing OrElse Context._session Is Nothing Then Return ""
+        Dim Ajustes As CapaDatos.DsParametrosTpv.ParametrosDelTerminalRow = Context._ticket.TerminalSettings
+        If Ajustes Is Nothing Then Return ""
+        Dim Ranuras() As Decimal = {Ajustes.Forma_Pago1, Ajustes.Forma_Pago2, Ajustes.Forma_Pago3, Ajustes.Forma_Pago4, Ajustes.Forma_Pago5,
+                                    Ajustes.Forma_Pago6, Ajustes.Forma_Pago7, Ajustes.Forma_Pago8, Ajustes.Forma_Pago9, Ajustes.Forma_Pago10}
+        For Each Linea As PaymentLine In _lineas
+            Dim Ranura As Integer = Array.IndexOf(Ranuras, Linea.Amount)
+            If Ranura >= 0 Then
+                Dim Serie As String = Context._session.qga(Ranura + 1)
+                If Serie <> "" Then Return Serie
+            End If
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' Shows the payment screen for Documento. True when the user leaves it without paying.
+    ''' </summary>
+    Public Function MostrarPantallaCobro(ByVal Documento As DocumentHeader) As Boolean
+        If Context._dialogs Is Nothing Then Return True
+        Dim Cobrado As Boolean = False
+        Context._dialogs.SelectCustomer(Me, Documento, Cobrado)
+        If Not Cobrado Then Return True
+        Documento.Lines = LineasDeCobro()
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Shows the screen that redistributes the payments of a document: Original as it was, Nueva
+    ''' the new distribution. True when the user leaves it without changes.
+    ''' </summary>
+    Public Function mbq(ByVal Original As DocumentHeader, ByRef Nueva As DocumentHeader) As Boolean
+        If Context._dialogs Is Nothing Then Return True
+        Dim Cambios As Boolean = False
+        Context._dialogs.ConfirmCustomerChange(Me, Original, Nueva, Cambios)
+        If Not Cambios Then Return True
+        Nueva.Lines = LineasDeCobro()
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The sale is paid when nothing is left pending; the payments are then written into the
+    ''' order as made payments (Comandas_Pagos, Estado 0).
+    ''' </summary>
+    Public Function ConfirmarPagos() As Boolean
+        If _pendiente > 0 AndAlso _total > 0 Then Return False
+        Dim Pedido As Order2 = Context.Order
+        If Pedido IsNot Nothing AndAlso Pedido.Lin(9) IsNot Nothing Then
+            For Each Linea As PaymentLine In _lineas
+                Dim Pago As CapaDatos.DsComandas.Comandas_PagosRow = DirectCast(Pedido.Lin(9).NewRow, CapaDatos.DsComandas.Comandas_PagosRow)
+                Pago.Linea = Pedido.Lineas_MaximoValorEntero(9) + 1
+                Pago.Forma_Pago = Linea.Amount
+                Dim Forma As CashPayment = TryCast(FindPaymentForm(Linea.Amount), CashPayment)
+                Pago.Forma_Pago_Destino = If(Forma IsNot Nothing, Forma.Tendered, Linea.Amount)
+                Pago.Importe = Linea.Discount
+                Pago.Entregado = If(Linea.Total <> 0, Linea.Total, Linea.Discount)
+                Pago.Cambio = Linea.Change
+                Pago.Estado = 0
+                Pago.IdPago = ""
+                Pago.MetaInfo = If(Linea.Info Is Nothing, "", Linea.Info.ToString())
+                Pago.Origen = 0
+                Pago.Devolucion = If(Linea.IsRefund, 1, 0)
+                Pago.Empleado = 0
+                Pedido.Lin(9).Rows.Add(Pago)
+            Next
+        End If
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The made payments as the payment lines of a document header.
+    ''' </summary>
+    Private Function LineasDeCobro() As List(Of PaymentMethodAmount)
+        Dim Lista As New List(Of PaymentMethodAmount)
+        For Each Linea As PaymentLine In _lineas
+            Dim Forma As CapaDatos.DsParametrosTpv.FormasDePagoRow = Nothing
+            If Context.PaymentMethods IsNot Nothing Then Forma = Context.PaymentMethods.FindByCodigo(Linea.Amount)
+            Lista.Add(New PaymentMethodAmount With {._paymentMethod = Forma, ._amount = Linea.Discount})
+        Next
+        Return Lista
+    End Function
+
+    Private Function IsGeneralPayment() As Boolean
+        Return _pagoGeneralRealizado
+    End Function
+
+    Private Function FindPaymentForm(ByVal FormaPago As Decimal) As IPaymentContext
+        Dim Forma As IPaymentContext = Nothing
+        If _formasPago IsNot Nothing Then _formasPago.TryGetValue(FormaPago, Forma)
+        Return Forma
+    End Function
+
+    ''' <summary>
+    ''' An amount beyond what a document can hold is refused. The amount in Moneda comes back in
+    ''' ImporteFinal unchanged (payments are taken in the terminal's currency).
+    ''' </summary>
+    Private Function ValidateAmount(ByVal FormaPago As Decimal, ByVal Moneda As String, ByVal Importe As Decimal, ByRef ImporteFinal As Decimal) As Boolean
+        If Math.Abs(Importe) > CDec(OrderEntry.MaxAmount) Then Return False
+        ImporteFinal = Importe
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' The taxable method already used, which any further taxable payment must use too (0 none).
+    ''' </summary>
+    Private Function ExclusivePaymentForm() As Decimal
+        For Each Linea As PaymentLine In _lineas
+            Dim Forma As IPaymentContext = FindPaymentForm(Linea.Amount)
+            If Forma IsNot Nothing AndAlso Forma.IsTaxable Then Return Forma.Total
+        Next
+        Return 0
+    End Function
+
+    ''' <summary>
+    ''' The gateway of the pending charge or order, "" when it has none.
+    ''' </summary>
+    Private Function SelectedGateway() As String
+        Dim FormaPago As Decimal
+        If Context.PendingCharge IsNot Nothing Then
+            FormaPago = Context.PendingCharge.Forma_Pago
+        ElseIf Context.PendingOrder IsNot Nothing Then
+            FormaPago = Context.PendingOrder.Forma_Pago
+        Else
+            Return ""
+        End If
+        Return Context._session.GetGateway(Context._ticket.GetSerializedPayment(FormaPago))
+    End Function
+
+    Private Function HasOtherPayments() As Boolean
+        Return _lineas.Count > 0
+    End Function
+
+    Private Function HasPaymentOfType(ByVal Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales) As Boolean
+        Return _lineas.Exists(Function(l) HasType(l, Tipo))
+    End Function
+
+    ''' <summary>
+    ''' Opens the terminal's drawer for a payment of Importe.
+    ''' </summary>
+    Private Sub OpenDrawer(ByVal Importe As Decimal, ByVal EsCredito As Boolean)
+        If Context._terminal IsNot Nothing Then Context._terminal.Abrir(Importe)
+    End Sub
+
+    ''' <summary>
+    ''' Takes the paid lines into the distribution: what is paid, handed over, the change and what
+    ''' is left pending.
+    ''' </summary>
+    Private Sub ApplyPayments(ByVal Lineas As List(Of PaymentLine))
+        For Each Linea As PaymentLine In Lineas
+            If Not Linea.IsPaid Then Continue For
+            _lineas.Add(Linea)
+            _pagado += Linea.Discount
+            _entregado += If(Linea.Total <> 0, Linea.Total, Linea.Discount)
+            _cambio += Linea.Change
+        Next
+        _pendiente = _total - _pagado
+    End Sub
 
     ''' <summary>
     ''' Returns the lines for one method id and amount. Every refusal comes back as a single unpaid

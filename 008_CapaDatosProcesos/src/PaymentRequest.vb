@@ -50,6 +50,18 @@ Public Class PaymentRequest
 
     Public DocumentPayment As CapaDatos.DsDocumentos.Documentos_PagosRow
 
+    ''' <summary>
+    ''' The order being paid; the confirmed payments are written into its payment rows.
+    ''' </summary>
+    Public Order As Order2
+
+    ''' <summary>
+    ''' A charge or an order payment still pending at a payment gateway; while one is set, payments
+    ''' must go through that gateway.
+    ''' </summary>
+    Public PendingCharge As CapaDatos.DsDocumentos.Documentos_PagosRow
+    Public PendingOrder As CapaDatos.DsComandas.Comandas_PagosRow
+
     Public _dialogs As IPosDialogs
 
 End Class

@@ -46,6 +46,34 @@ Partial Public Class PosDocumentsLoader
     End Sub
 
     ''' <summary>
+    ''' The status of the load (Current when the documents were read), its message ("" when they
+    ''' were) and the page of documents read.
+    ''' </summary>
+    Public Function GetStatus() As PosDocumentScope Implements IResultSet(Of PosDocumentScope, PaymentBatch).GetStatus
+        Return _header
+    End Function
+
+    Public Function GetMessage() As String Implements IResultSet(Of PosDocumentScope, PaymentBatch).GetMessage
+        Return GetErrorText()
+    End Function
+
+    Public Function GetData() As PaymentBatch Implements IResultSet(Of PosDocumentScope, PaymentBatch).GetData
+        Return _body
+    End Function
+
+    ''' <summary>
+    ''' The status as the error code the web link answers with (0 when the documents were read).
+    ''' </summary>
+    Public Function GetErrorCode() As ErrorMessages.ErrorCode Implements IRequestHandler(Of WebLink_ComandosEncriptados_InOut.wsOutputGetPOSDocuments).GetErrorCode
+        Return CType(CInt(_header), ErrorMessages.ErrorCode)
+    End Function
+
+    Public Function GetErrorText() As String Implements IRequestHandler(Of WebLink_ComandosEncriptados_InOut.wsOutputGetPOSDocuments).GetErrorText
+        If _header = PosDocumentScope.Current Then Return ""
+        Return _header.ToString()
+    End Function
+
+    ''' <summary>
     ''' Builds one POSDocument per header row with its VAT breakdown, payments, lines and nested
     ''' sub-items. Employee and tender names come from _body.bdjp and _body.bdjq by Id, and an
     ''' unknown Id gives an empty name.

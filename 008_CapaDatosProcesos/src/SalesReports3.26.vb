@@ -344,10 +344,10 @@ Partial Public Class SalesReports3
                 Dim dImporte2() As Decimal = Nothing
                 Dim i As Integer = 0
                 'Valores
-                oCierre.ysb(iTurno, dCantidad, sConcepto2, dImporte2)
+                oCierre.LeerDesgloseCaja(iTurno, dCantidad, sConcepto2, dImporte2)
                 Dim dTotalCaja As Decimal = 0D
                 Dim bHayImporte As Boolean = False
-                ' This loop reads indices 1 to 99, so ysb must return arrays of at least 100
+                ' This loop reads indices 1 to 99, so LeerDesgloseCaja must return arrays of at least 100
                 ' elements. Index 0 is never read.
                 For i = 1 To 99
                     If dCantidad(i) > 0 Then

@@ -392,7 +392,7 @@ Partial Public Class SalesReports3
             Dim drO As DsInformes.DtLiquidacionSdoRow
             For Each drO In azfi.Select
                 ' The document number is derived from the series and number of the header row.
-                Dim NumDoc As Decimal = DocumentoVenta.gzl(drO.Serie, drO.Numero)
+                Dim NumDoc As Decimal = DocumentoVenta.ObtenerNumeroDocumentoGS(drO.Serie, drO.Numero)
                 ' Each fetched header adds one row to azfj; the last four arguments are always 0,
                 ' "" and 0.
                 azfj.apew(drO.Total_Con_Propina, drO.Fecha, drO.Numero_Documento, drO.Numero, drO.Repartidor, drO.Nombre, drO.Serie, NumDoc, 0, "", 0)

@@ -458,11 +458,11 @@ Partial Public Class SalesReports3
 
             Dim i As Integer = 0
 
-            blArq.LeerTiposCaja(Turno, aTipo, aDescripcion, aImportes)
+            blArq.LeerDesgloseCaja(Turno, aTipo, aDescripcion, aImportes)
 
             Salidas = 0
             Dim HayTalon As Boolean = False
-            ' Indices 1 to 99 are read, so LeerTiposCaja must return arrays of at least 100
+            ' Indices 1 to 99 are read, so LeerDesgloseCaja must return arrays of at least 100
             ' elements; index 0 is ignored.
             For i = 1 To 99
 

@@ -346,7 +346,7 @@ Partial Public Class SalesReports3
 
             ' vSerieAnt holds the series of the last document processed, and is empty when no
             ' documents were loaded.
-            Dim aSerie As String = FiscalRegistry.GetSerieDescription(vSerieAnt)
+            Dim aSerie As String = FiscalRegistry.DescripcionSerie(vSerieAnt)
             Me.AsignarParametro("DescSerie", aSerie, True)
             Me.EnlazarListado(GeneralTable)
             Me.EnlazarSublistado("ResumenIva", IvaTable)
@@ -399,7 +399,7 @@ Partial Public Class SalesReports3
             impresion.EscribirTexto(Traducs.Traducs.Traduc(5891) & Me.Parametro("Turno").ToString)
             impresion.EscribirTexto("SERIE : " & Me.SelectedSerie)
 
-            Dim aSerie As String = FiscalRegistry.GetSerieDescription(Me.SelectedSerie)
+            Dim aSerie As String = FiscalRegistry.DescripcionSerie(Me.SelectedSerie)
             impresion.EscribirTexto(aSerie)
 
             If Me.ShowPrintTime Then impresion.EscribirTexto(Traducs.Traducs.Traduc(5896) & Date.Now.ToLongTimeString)

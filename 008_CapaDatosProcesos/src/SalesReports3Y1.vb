@@ -358,14 +358,14 @@ Partial Public Class SalesReports3
                         rd_Numeraedr = LosMovimientoscdE
                     End If
 
-                    aCajDEAcumulada.bdye = LosMovimientoscdE
+                    aCajDEAcumulada.iPeriodoCopiaHastaSeguimiento = LosMovimientoscdE
 
-                    If aCajDEAcumulada.yqa Then
+                    If aCajDEAcumulada.bCopiaDePeriodosNecesarios Then
                         ' Only closings whose date falls inside the report's date range are
                         ' merged.
-                        If aCajDEAcumulada.bdyf >= Me.ParametroDate("FechaInicial") AndAlso aCajDEAcumulada.bdyf <= Me.ParametroDate("FechaFinal") Then
+                        If aCajDEAcumulada.dtFecha_Inicial_Periodo >= Me.ParametroDate("FechaInicial") AndAlso aCajDEAcumulada.dtFecha_Inicial_Periodo <= Me.ParametroDate("FechaFinal") Then
 
-                            aCajDEAcumulada.yno()
+                            aCajDEAcumulada.RecopiarArchivos()
 
                             ' For all shifts the whole line table is merged; otherwise only rows
                             ' of the chosen shift are copied through dsC.

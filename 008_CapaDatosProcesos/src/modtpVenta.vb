@@ -278,7 +278,7 @@ Partial Public Class DeliveryNoteInvoicer
                 TADAlbaranes.Update(dtClientFinal)
 
                 cliente.Grabar(False, True, True, True)
-                docActu.gwp()
+                docActu.ConfirmNumber()
 
                 Dim mensError As String = ""
                 ' A failed registration is shown and recorded, but the invoice stays saved and
@@ -293,7 +293,7 @@ Partial Public Class DeliveryNoteInvoicer
                     ' invoice processed.
                     numeroFactura = estruct._invoiceNumbers(estruct._lastIndex)
                     ' Payments are applied only when charging and the payment set has entries.
-                    If pagos.gzs.Count > 0 Then
+                    If pagos.Entries.Count > 0 Then
                         docActu.guv(pagos)
                         grabado = True
                         'hay que grabar el documento para que grabenp los pagos
@@ -433,7 +433,7 @@ Partial Public Class DeliveryNoteInvoicer
 
                     If estruct._printAfterSave Then
                         numeroFactura = estruct._invoiceNumbers(estruct._lastIndex)
-                        If pagos.gzs.Count > 0 Then
+                        If pagos.Entries.Count > 0 Then
                             docActu.guv(pagos)
                             grabado = True
                             'hay que grabar el documento para que grabe los pagos
@@ -451,7 +451,7 @@ Partial Public Class DeliveryNoteInvoicer
                 ' In this branch the customer is saved, and gwp called, once after all its
                 ' sub-customer invoices rather than once per invoice.
                 cliente.Grabar(False, True, True, True)
-                docActu.gwp()
+                docActu.ConfirmNumber()
 
                 CustomerMaintenance.agna(docActu.Cabecera.Codigo_Cliente, "")
 
