@@ -46,7 +46,43 @@ Public Class ArticleLineContext
         Public Commission As Decimal
         Public IsApproved As Boolean
 
+        ''' <summary>
+        ''' The price worked out for the line (rounded, as computed, and the theoretical sale
+        ''' price), its discount percentage and whether an offer gave them.
+        ''' </summary>
+        Public Precio As Decimal
+        Public PrecioSinRedondear As Decimal
+        Public Precio2 As Decimal
+        Public Dto As Decimal
+        Public ConOferta2 As Boolean
+
     End Structure
+
+    ''' <summary>
+    ''' Works out _discountDetails from the rows set: the customer's agreed price first, then the
+    ''' tariff, then the temporary price, then the profile's first price; prices with VAT included
+    ''' and the first discount of the agreement or tariff.
+    ''' </summary>
+    Public Sub qsb()
+        Dim Precio As Decimal = 0
+        Dim Dto As Decimal = 0
+        If _agreedPrice IsNot Nothing Then
+            Precio = If(_agreedPrice.IsNull("Precio_Con_Iva"), 0D, _agreedPrice.Precio_Con_Iva)
+            Dto = If(_agreedPrice.IsNull("Dto1"), 0D, _agreedPrice.Dto1)
+        ElseIf _tariff IsNot Nothing Then
+            Precio = If(_tariff.IsNull("Precio_Con_IVA"), 0D, _tariff.Precio_Con_IVA)
+            Dto = If(_tariff.IsNull("Dto1"), 0D, _tariff.Dto1)
+        ElseIf _temporaryPrice IsNot Nothing AndAlso Not _temporaryPrice.IsNull("Precio") Then
+            Precio = _temporaryPrice.Precio
+        ElseIf _profileArticle IsNot Nothing AndAlso Not _profileArticle.IsNull("PVP1") Then
+            Precio = _profileArticle.PVP1
+        End If
+        _discountDetails.PrecioSinRedondear = Precio
+        _discountDetails.Precio = CapaUtil.zDecimales.FPrecio(Precio)
+        _discountDetails.Precio2 = _discountDetails.Precio
+        _discountDetails.Dto = Dto
+        _discountDetails.ConOferta2 = False
+    End Sub
 
 
     ''' <summary>

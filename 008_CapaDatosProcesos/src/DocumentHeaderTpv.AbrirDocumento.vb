@@ -99,12 +99,77 @@ Public Class DocumentHeader
         Return DirectCast(Origen.MemberwiseClone(), DocumentHeader)
     End Function
 
+    ''' <summary>
+    ''' The header of a saved sale: its type, series and number, amounts, amount handed over and
+    ''' change, and its made payments as lines in the terminal's payment methods.
+    ''' </summary>
+    Public Shared Function qcq(ByVal Documento As DocumentoVenta, ByVal Terminal As PosTerminalConfig) As DocumentHeader
+        Dim Cabecera As New DocumentHeader
+        With Documento.Cabecera
+            Cabecera.DocumentType = CType(CInt(.Tipo), CapaUtil.ModTiposTpv.TiposDocumento)
+            Cabecera.DocumentSeries = .Serie
+            Cabecera.DocumentNumber = .Numero_Documento
+            Cabecera.CustomerName = .Nombre_Cliente
+            Cabecera.SubtotalAmount = .Total_Con_Propina
+            Cabecera.TotalAmount = .Total_Con_Propina
+            Cabecera.TaxAmount = .Importe_IVA1 + .Importe_IVA2 + .Importe_IVA3 + .Importe_IVA4 + .Importe_IVA5
+            Cabecera.TipAmount = .Importe_Entregado
+            Cabecera.ChangeAmount = .Cambio
+            Cabecera.ServiceCharge = .Total_Entregado_Divisas_Gibraltar
+            Cabecera.RoundingAmount = .Cambio_Divisas_Gibraltar
+            Cabecera.SurchargeAmount = .Importe_Pago_Puntos
+            Cabecera.IsTaxIncluded = .IVA_Incluido
+            Cabecera.IsGift = .Regalo
+            Cabecera.IsDelivery = .Servicio_Domicilio
+            Cabecera.PrintTitle = .Num_Habitacion_Hotel
+        End With
+        Cabecera.Lines = New List(Of PaymentMethodAmount)
+        If Documento.Lin(8) IsNot Nothing Then
+            For Each Pago As CapaDatos.DsDocumentos.Documentos_PagosRow In Documento.Lin(8).Select(String.Format("Estado = {0}", 0))
+                Cabecera.PaidAmount += Pago.Importe_Pago
+                Cabecera.Lines.Add(New PaymentMethodAmount With {._paymentMethod = Terminal.ObtenerFormaPago(Pago.Forma_Pago, True), ._amount = Pago.Importe_Pago})
+            Next
+        End If
+        Cabecera.IsPaid = Cabecera.PaidAmount >= Cabecera.TotalAmount
+        Return Cabecera
+    End Function
+
+    ''' <summary>
+    ''' True when a payment line is in a method of the special type Tipo.
+    ''' </summary>
+    Public Function qcq(ByVal Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales) As Boolean
+        If Lines Is Nothing Then Return False
+        For Each Linea As PaymentMethodAmount In Lines
+            If Linea._paymentMethod IsNot Nothing AndAlso Not Linea._paymentMethod.IsNull("Tipo_FP") AndAlso Linea._paymentMethod.Tipo_FP = Tipo Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The payment lines in a method of the special type Tipo pass to the method FormaPago.
+    ''' </summary>
+    Public Sub qcq(ByVal Tipo As CapaUtil.ModTiposTpv.TiposFPEspeciales, ByVal FormaPago As CapaDatos.DsParametrosTpv.FormasDePagoRow)
+        If Lines Is Nothing OrElse FormaPago Is Nothing Then Return
+        For i As Integer = 0 To Lines.Count - 1
+            Dim Linea As PaymentMethodAmount = Lines(i)
+            If Linea._paymentMethod IsNot Nothing AndAlso Not Linea._paymentMethod.IsNull("Tipo_FP") AndAlso Linea._paymentMethod.Tipo_FP = Tipo Then
+                Linea._paymentMethod = FormaPago
+                Lines(i) = Linea
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Set when the sale was paid in foreign currency.
+    ''' </summary>
     Public Property IsReadOnly() As Boolean
         Get
-
+            Return _isReadOnly
         End Get
         Set(ByVal value As Boolean)
+            _isReadOnly = value
         End Set
     End Property
+    Private _isReadOnly As Boolean
 
 End Class

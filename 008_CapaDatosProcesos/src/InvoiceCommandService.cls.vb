@@ -188,7 +188,7 @@ Partial Public Class InvoiceCommandService
         header.DocumentSeries = header.DocumentNumber
 
         Dim alternativeSeries = ""
-        If order.UsesAlternativeSeries Then
+        If order.TieneSerieTipo Then
             alternativeSeries = seriesCatalog.GetAlternativeSeries(CType(order.Cabecera.Tipo, TiposComanda))
         End If
         If alternativeSeries <> "" Then
@@ -207,12 +207,12 @@ Partial Public Class InvoiceCommandService
                 header.DocumentSeries = paymentSeries
             End If
 
-            If order.IsPendingInvoice Then
+            If order.EsVentaPublica Then
                 header.DocumentSeries = seriesCatalog.GetPendingSeries(CType(order.Cabecera.Tipo, TiposComanda))
                 usesPendingSeries = True
             End If
         Else
-            If order.IsPendingInvoice Then
+            If order.EsVentaPublica Then
                 header.DocumentSeries = seriesCatalog.GetPendingSeries(CType(order.Cabecera.Tipo, TiposComanda))
                 usesPendingSeries = True
             End If
@@ -385,8 +385,8 @@ Partial Public Class InvoiceCommandService
                 _log.AnyadirMensaje(String.Format("  Enviando factura {0} a fidelización {1}...", document.Cabecera.Numero_Documento, provider.ProviderCode))
 
 
-                Dim coupons = order.GetCoupons()
-                Dim sendResult = provider.SendInvoice(CInt(employee), $"Empleado {employee}", document, order.LoyaltyCard, coupons)
+                Dim coupons = order.ObtenerCupones()
+                Dim sendResult = provider.SendInvoice(CInt(employee), $"Empleado {employee}", document, order.CodigoLoyalty, coupons)
 
 
                 If Not sendResult.Item1 Then

@@ -871,7 +871,7 @@ Partial Public Class Order2
                ' Supplements take the line's destination VAT instead of keeping their own.
                supNuevo.Codigo_IVA = nuevaLinea.Codigo_IVA
                supNuevo.IVA = nuevaLinea.IVA
-               mje(supNuevo)
+               UpdateSupplementTotals(supNuevo)
             End If
 
             Lin(Tabla.Suplementos).Rows.Add(supNuevo)
@@ -895,12 +895,12 @@ Partial Public Class Order2
 
          If LineaComanda.Tipo <> 1 Then
             ' The line's Suplemento, Suplemento_Sin_Invita and Puntos_Regalo_Suplemento are
-            ' rebuilt from the supplements just copied, and then mlu runs on the line. VB passes
+            ' rebuilt from the supplements just copied, and then UpdateLineTotals runs on the line. VB passes
             ' these row properties ByRef by writing the results back into the row after mjh
             ' returns.
             Dim supsLinea As CapaDatos.DsComandas.Comandas_SuplementosRow() = DirectCast(Lin(Tabla.Suplementos).Select("Linea_Comandas = " & nuevaLinea.Linea), CapaDatos.DsComandas.Comandas_SuplementosRow())
             mjh(supsLinea, nuevaLinea.Suplemento, nuevaLinea.Suplemento_Sin_Invita, nuevaLinea.Puntos_Regalo_Suplemento)
-            mlu(nuevaLinea)
+            UpdateLineTotals(nuevaLinea)
          End If
       End If
 
@@ -909,7 +909,7 @@ Partial Public Class Order2
 
    ''' <summary>
    ''' Reprices one line and its free supplements through calculador at the given tier. It runs only
-   ''' when mnt accepts the line. mlu runs on the line only if the price, the first discount
+   ''' when mnt accepts the line. UpdateLineTotals runs on the line only if the price, the first discount
    ''' percentage or the supplement sum changed.
    ''' </summary>
    Private Sub RecalcularPrecioLinea(linea As CapaDatos.DsComandas.Comandas_LineasRow, nivelPrecio As PriceTier, calculador As ArticlePriceCalculator, tasas As PosTerminalConfig, tarifa As Decimal)
@@ -1057,7 +1057,7 @@ Partial Public Class Order2
          End If
 
          ' This price is set after hayCambios was computed. A change in the treatment price alone
-         ' therefore does not trigger mlu at the end.
+         ' therefore does not trigger UpdateLineTotals at the end.
          If linea.Tipo_Desglose = 5 Then
             linea.Precio = TreatmentCalculator.qpq(Me, linea, calculador.Result.rsh)
          End If
@@ -1094,7 +1094,7 @@ Partial Public Class Order2
             supLinea.Regalo = linea.Regalo
             supLinea.Tipo_Vip = calculador.LineNumber
 
-            mje(supLinea)
+            UpdateSupplementTotals(supLinea)
          Next
 
          Dim supsLinea As CapaDatos.DsComandas.Comandas_SuplementosRow() = DirectCast(Lin(Tabla.Suplementos).Select("Linea_Comandas = " & linea.Linea), CapaDatos.DsComandas.Comandas_SuplementosRow())
@@ -1110,7 +1110,7 @@ Partial Public Class Order2
          linea.Suplemento_Sin_Invita = sumaSupSinInvita
 
          If hayCambios Then
-            mlu(linea)
+            UpdateLineTotals(linea)
          End If
 
       End If
@@ -1119,7 +1119,7 @@ Partial Public Class Order2
 
    ''' <summary>
    ''' Switches every price of the order between VAT-included and VAT-excluded, using each row's own
-   ''' rate. It then recomputes with moi and forces Total_Comanda back to its previous value by
+   ''' rate. It then recomputes with TotalizarComanda_Ajustes and forces Total_Comanda back to its previous value by
    ''' adjusting one line.
    ''' </summary>
    Public Sub moh(precio_Con_Iva As Boolean)
@@ -1149,13 +1149,13 @@ Partial Public Class Order2
                dsuplemento.Precio_Teorico_Venta = zRutinas.IvaCambiarIncluidoAnyadido(dsuplemento.Precio_Teorico_Venta, ivaActual, precio_Con_Iva)
                dsuplemento.Precio_Sin_Invita = zRutinas.IvaCambiarIncluidoAnyadido(dsuplemento.Precio_Sin_Invita, ivaActual, precio_Con_Iva)
 
-               mje(dsuplemento)
+               UpdateSupplementTotals(dsuplemento)
 
             Next
 
             Dim supsLinea As CapaDatos.DsComandas.Comandas_SuplementosRow() = DirectCast(Lin(Tabla.Suplementos).Select("Linea_Comandas = " & drow1.Linea), CapaDatos.DsComandas.Comandas_SuplementosRow())
             ' Supplements were converted above, so this sum is made from converted prices before
-            ' mlu runs on the line. The three row properties are written back after mjh returns,
+            ' UpdateLineTotals runs on the line. The three row properties are written back after mjh returns,
             ' because VB copies ByRef properties back.
             mjh(supsLinea, drow1.Suplemento, drow1.Suplemento_Sin_Invita, drow1.Puntos_Regalo_Suplemento)
 
@@ -1209,9 +1209,9 @@ Partial Public Class Order2
                drow1.Dto1_Importe = zRutinas.IvaCambiarIncluidoAnyadido(drow1.Dto1_Importe, ivaActual, precio_Con_Iva)
             End If
 
-            ' mlu runs after the price and discount are converted, so it works on converted
+            ' UpdateLineTotals runs after the price and discount are converted, so it works on converted
             ' values.
-            mlu(drow1)
+            UpdateLineTotals(drow1)
 
             ' The Sin_Invita and Sin_Oferta copies are overwritten with the discount as it stands
             ' after the conversion. Any earlier values held there are lost after a switch.
@@ -1234,7 +1234,7 @@ Partial Public Class Order2
          End If
 
          ' Recomputed from the converted rows before the difference is measured.
-         moi()
+         TotalizarComanda_Ajustes()
 
 
          ' sum_Cabe holds Total_Comanda from before the switch. Any difference left after the
@@ -1301,13 +1301,13 @@ Partial Public Class Order2
                ' line still add up to Precio.
                drow1.Precio_Teor_Aux_Comb = drow1.Precio - drow1.Precio_Teor_Base_Comb
 
-               mlu(drow1)
+               UpdateLineTotals(drow1)
                Exit For
 
             Next
 
             ' Runs again only when a line was adjusted.
-            moi()
+            TotalizarComanda_Ajustes()
          End If
 
       End If
@@ -1470,13 +1470,13 @@ Partial Public Class Order2
       Dim desglose As New CapaDatos.DsDesgloseComanda()
 
       Dim cabecera As CapaDatos.DsDesgloseComanda.CabeceraRow = desglose.Cabecera.NewCabeceraRow()
-      cabecera.Tipo = Cabecera.Tipo
-      cabecera.Salon_Barra = Cabecera.Salon_Barra
-      cabecera.Numero_Referencia = Cabecera.Numero_Referencia
-      cabecera.Recargo = Cabecera.Recargo_Total
-      cabecera.Descuento = Cabecera.Dto_Total
-      cabecera.Propina = Cabecera.Propina
-      cabecera.Total = Cabecera.Total_Con_Propina
+      cabecera.Tipo = Me.Cabecera.Tipo
+      cabecera.Salon_Barra = Me.Cabecera.Salon_Barra
+      cabecera.Numero_Referencia = Me.Cabecera.Numero_Referencia
+      cabecera.Recargo = Me.Cabecera.Recargo_Total
+      cabecera.Descuento = Me.Cabecera.Dto_Total
+      cabecera.Propina = Me.Cabecera.Propina
+      cabecera.Total = Me.Cabecera.Total_Con_Propina
       desglose.Cabecera.AddCabeceraRow(cabecera)
 
       For Each linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
@@ -2301,10 +2301,10 @@ Partial Public Class Order2
 
    ''' <summary>
    ''' Copies customer data from documento into the header. When recalcularPrecios is set, it also
-   ''' reprices every line according to documento.bfqr, then runs moi. Nothing is done when
+   ''' reprices every line according to documento.bfqr, then runs TotalizarComanda_Ajustes. Nothing is done when
    ''' documento.IsEnabled is False.
    ''' </summary>
-   Public Sub mrv(documento As SalesDocumentBase, recalcularPrecios As Boolean, calcPerfil As ArticlePriceCalculator, calcTarifa As ArticlePriceCalculator, contexto As ArticleLineContext, tasas As PosTerminalConfig, tarifa As Decimal, fecha As DateTime)
+   Public Sub ApplyDocument(documento As SalesDocumentBase, recalcularPrecios As Boolean, calcPerfil As ArticlePriceCalculator, calcTarifa As ArticlePriceCalculator, contexto As ArticleLineContext, tasas As PosTerminalConfig, tarifa As Decimal, fecha As DateTime)
 
       If documento.IsEnabled Then
          Cabecera.Codigo_Cliente = documento.BaseAmount
@@ -2331,9 +2331,9 @@ Partial Public Class Order2
 
          msb(documento.ManualAmount)
 
-         ' Without repricing, only moi runs after the customer data is copied.
+         ' Without repricing, only TotalizarComanda_Ajustes runs after the customer data is copied.
          If Not recalcularPrecios Then
-            moi()
+            TotalizarComanda_Ajustes()
             Return
          End If
 
@@ -2353,7 +2353,7 @@ Partial Public Class Order2
 
          Else
             ' bfqr picks the pricing source for every line. A value outside these four cases
-            ' leaves prices as they are, and only moi runs.
+            ' leaves prices as they are, and only TotalizarComanda_Ajustes runs.
             Select Case documento.FlowKind
                Case CustomerMaintenance.OrderFlowKind.Tarifa
                   For Each linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select
@@ -2407,7 +2407,7 @@ Partial Public Class Order2
                         contexto._tariff = tarifaFactur
                         contexto._agreedPrice = precioPactadoRow
                         contexto.qsb()
-                        precioPactado = contexto._discountDetails.qsj * (1 - contexto._discountDetails.qsm / 100)
+                        precioPactado = contexto._discountDetails.Precio * (1 - contexto._discountDetails.Dto / 100)
                      End If
 
                      ' When prices are equal, the order of the checks below decides: profile
@@ -2425,7 +2425,7 @@ Partial Public Class Order2
             End Select
          End If
 
-         moi()
+         TotalizarComanda_Ajustes()
       End If
 
    End Sub
@@ -2989,5 +2989,1002 @@ Partial Public Class Order2
       Next
    End Sub
 
+#Region "Líneas, totales y estado de la comanda"
+   ''' <summary>
+   ''' The Estado given to payments that have gone to an invoice of delivery notes, so that the
+   ''' delivery note itself no longer takes them (documents take payments in Estado 0).
+   ''' </summary>
+   Private Const EstadoPagoFacturado As Integer = 3
+
+   ''' <summary>
+   ''' Most lines an order can hold.
+   ''' </summary>
+   Private Const MaxLineas As Integer = 999
+
+   ''' <summary>
+   ''' A new order starts with every field defined: 0, "", False, the minimum date or the empty
+   ''' GUID, prices with VAT included, shift 1, dated today and opened now.
+   ''' </summary>
+   Protected Overrides Sub ValoresInicialesCabecera(ByRef Registro As DataRow)
+      InitializeRow(Registro)
+      Cabecera.IVA_Incluido = True
+      Cabecera.Turno = 1
+      Cabecera.Fecha = Date.Today
+      Cabecera.Hora_Apertura = Date.Now
+   End Sub
+
+   Protected Overrides Sub ValoresInicialesLineas(nTabla As Integer, ByRef dr As DataRow)
+      If nTabla = Tabla.Lineas Then
+         InitializeLineRow(DirectCast(dr, CapaDatos.DsComandas.Comandas_LineasRow))
+      Else
+         InitializeRow(dr)
+      End If
+   End Sub
+
+   ''' <summary>
+   ''' Gives every empty field of an order line its initial value, as a line the order screen
+   ''' starts from: sub-table 1, entered now, prices that may be changed.
+   ''' </summary>
+   Public Shared Sub InitializeLineRow(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      Dim Nueva As Boolean = Linea.IsNull("Hora")
+      InitializeRow(Linea)
+      If Nueva Then
+         Linea.Hora = Date.Now
+         Linea.Submesa = 1
+         Linea.Precio_Modificable = True
+         Linea.Tipo_Precio_Cons = -1
+      End If
+   End Sub
+
+   ''' <summary>
+   ''' Fills the empty fields of a row: numbers 0, text "", flags False, dates the minimum date and
+   ''' binary fields the empty GUID.
+   ''' </summary>
+   Private Shared Sub InitializeRow(ByVal Fila As DataRow)
+      For Each Columna As DataColumn In Fila.Table.Columns
+         If Not Fila.IsNull(Columna) Then Continue For
+         Dim Tipo As Type = Columna.DataType
+         If Tipo Is GetType(String) Then
+            Fila(Columna) = ""
+         ElseIf Tipo Is GetType(Boolean) Then
+            Fila(Columna) = False
+         ElseIf Tipo Is GetType(Date) Then
+            Fila(Columna) = zSQL.FechaMinima
+         ElseIf Tipo Is GetType(Byte()) Then
+            Fila(Columna) = zGUID.VALOR_NULO
+         ElseIf Tipo Is GetType(Decimal) OrElse Tipo Is GetType(Integer) OrElse Tipo Is GetType(Short) OrElse Tipo Is GetType(Long) OrElse Tipo Is GetType(Double) Then
+            Fila(Columna) = Convert.ChangeType(0, Tipo)
+         End If
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' Starts a new, empty order in memory (its key and header are set by the caller).
+   ''' </summary>
+   Public Sub mqf()
+      MyBase.Nuevo(0, 0, 0, 0)
+   End Sub
+
+   ''' <summary>
+   ''' Opens the order of a table or bar (Tipo, Salon, Referencia, Terminal) for this terminal:
+   ''' the stored one when it exists, else a new one dated Fecha in shift Turno with the price
+   ''' list Tarifa. False with Mensaje when another terminal holds it.
+   ''' </summary>
+   Public Function mqn(ByVal Tipo As ModTiposTpv.TiposComanda, ByVal Salon As Decimal, ByVal Referencia As Decimal, ByVal Terminal As Decimal,
+                       ByVal Fecha As Date, ByVal Turno As Integer, ByVal Tarifa As Decimal, ByRef Mensaje As String) As Boolean
+      If Not Leer_o_Nuevo_ConBloqueo(CInt(Tipo), Salon, Referencia, Terminal) Then
+         Mensaje = If(CadenaExcepcion <> "", CadenaExcepcion, Traducs.Traducs.Traduc(6603))
+         Return False
+      End If
+      If Not bcdm Then
+         Cabecera.Fecha = Fecha
+         Cabecera.Turno = Turno
+         Cabecera.Tipo_Precio_Comanda = Tarifa
+      End If
+      If Tipo = ModTiposTpv.TiposComanda.Mesa Then Cabecera.Mesa = Referencia
+      Return True
+   End Function
+
+   ''' <summary>
+   ''' Locks the stored order while it is split, billed or moved.
+   ''' </summary>
+   Public Sub msq()
+      Bloquear()
+   End Sub
+
+   ''' <summary>
+   ''' Releases the order: its lock ends and the data is cleared.
+   ''' </summary>
+   Public Sub mss()
+      Desbloquear()
+      Limpiar()
+   End Sub
+
+   ''' <summary>
+   ''' Deletes the stored order (it has been billed or moved as a whole).
+   ''' </summary>
+   Public Sub mqr()
+      If HayDatos() Then Borrar(False, True, True)
+      Desbloquear()
+   End Sub
+
+   ''' <summary>
+   ''' Saves the order as it stands.
+   ''' </summary>
+   Public Sub mof()
+      Grabar(False, False, True, True)
+   End Sub
+
+   ''' <summary>
+   ''' The order this one is checked against (itself), and whether a header belongs to an order
+   ''' still open (Estado 0).
+   ''' </summary>
+   Public ReadOnly Property mhl As Order2
+      Get
+         Return Me
+      End Get
+   End Property
+
+   Public Function mws(ByVal Cab As CapaDatos.DsComandas.Comandas_CabeceraRow) As Boolean
+      Return Cab IsNot Nothing AndAlso Cab.Estado = 0
+   End Function
+
+   ''' <summary>
+   ''' The key the kitchen monitor knows the order by.
+   ''' </summary>
+   Public ReadOnly Property mrd As String
+      Get
+         Return String.Format("{0}-{1}-{2}-{3}", Cabecera.Tipo, Cabecera.Salon_Barra, Cabecera.Numero_Referencia, Cabecera.Terminal)
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' Recomputes one line: units by price plus the supplements, less the first discount (a
+   ''' percentage or a fixed amount) and the second (a percentage of what is left), and its points.
+   ''' </summary>
+   Public Sub UpdateLineTotals(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      Linea.Total_Sin_Dto_Linea = zDecimales.FPrecioParaTotal(Linea.Unidades * Linea.Precio + Linea.Suplemento)
+      If Linea.Dto1_De_Pct Then
+         Linea.Dto1_Importe = zDecimales.FPrecioParaTotal(Linea.Total_Sin_Dto_Linea * Linea.Dto1_Pct / 100)
+      End If
+      Linea.Dto2_Importe = zDecimales.FPrecioParaTotal((Linea.Total_Sin_Dto_Linea - Linea.Dto1_Importe) * Linea.Dto2_Pct / 100)
+      Linea.Total_Linea = Linea.Total_Sin_Dto_Linea - Linea.Dto1_Importe - Linea.Dto2_Importe
+      Linea.Total_Puntos_Linea = Linea.Unidades * Linea.Puntos_PLU
+      Linea.Total_Puntos_Regalo = Linea.Unidades * Linea.Puntos_Regalo + Linea.Puntos_Regalo_Suplemento
+   End Sub
+
+   ''' <summary>
+   ''' Recomputes one supplement: units by price.
+   ''' </summary>
+   Public Sub UpdateSupplementTotals(ByVal Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow)
+      Suplemento.Total_Linea = zDecimales.FPrecioParaTotal(Suplemento.Unidades * Suplemento.Precio)
+   End Sub
+
+   ''' <summary>
+   ''' The sums of a line's supplements: their totals, their totals before an invitation and their
+   ''' gift points.
+   ''' </summary>
+   Private Sub mjh(ByVal Suplementos() As CapaDatos.DsComandas.Comandas_SuplementosRow, ByRef Suma As Decimal, ByRef SumaSinInvita As Decimal, ByRef PuntosRegalo As Decimal)
+      Suma = 0
+      SumaSinInvita = 0
+      PuntosRegalo = 0
+      For Each Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow In Suplementos
+         Suma += Suplemento.Total_Linea
+         SumaSinInvita += zDecimales.FPrecioParaTotal(Suplemento.Unidades * Suplemento.Precio_Sin_Invita)
+         PuntosRegalo += Suplemento.Puntos_Regalo
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' Takes a line into the order (when it is not in it yet), recomputes it with its supplements
+   ''' and, unless SinTotalizar, the order totals.
+   ''' </summary>
+   Public Sub RegisterLine(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, Optional ByVal SinTotalizar As Boolean = False)
+      If Linea.RowState = DataRowState.Detached Then Lin(Tabla.Lineas).Rows.Add(Linea)
+      If Lin(Tabla.Suplementos) IsNot Nothing Then
+         Dim Suplementos() As CapaDatos.DsComandas.Comandas_SuplementosRow = DirectCast(Lin(Tabla.Suplementos).Select("Linea_Comandas = " & zSQL.Numero(Linea.Linea)), CapaDatos.DsComandas.Comandas_SuplementosRow())
+         If Suplementos.Length > 0 Then
+            mjh(Suplementos, Linea.Suplemento, Linea.Suplemento_Sin_Invita, Linea.Puntos_Regalo_Suplemento)
+         End If
+      End If
+      UpdateLineTotals(Linea)
+      If Not SinTotalizar Then TotalizarComanda_Ajustes()
+   End Sub
+
+   ''' <summary>
+   ''' Writes a line or a supplement into its table with its totals recomputed.
+   ''' </summary>
+   Public Sub Escribir_Tabla(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      If Linea.RowState = DataRowState.Detached Then Lin(Tabla.Lineas).Rows.Add(Linea)
+      UpdateLineTotals(Linea)
+   End Sub
+
+   Public Sub Escribir_Tabla(ByVal Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow)
+      If Suplemento.RowState = DataRowState.Detached Then Lin(Tabla.Suplementos).Rows.Add(Suplemento)
+      UpdateSupplementTotals(Suplemento)
+   End Sub
+
+   ''' <summary>
+   ''' Recomputes the order: the line total, the discount and surcharge (from their percentages
+   ''' when they are given as one), the VAT breakdown in up to five rates, the total, the total with
+   ''' tip, the number of items and the points.
+   ''' </summary>
+   Public Sub TotalizarComanda_Ajustes()
+      Dim TotalLineas As Decimal = 0
+      Dim Bultos As Decimal = 0
+      Dim Puntos As Decimal = 0
+      Dim Dinero As New zClsDinero()
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select()
+         TotalLineas += Linea.Total_Linea
+         Bultos += Linea.Unidades
+         Puntos += Linea.Total_Puntos_Linea
+         Dinero.SumarDinero(New zClsDineroUnitario(Linea.Total_Linea, Linea.Codigo_IVA, Linea.IVA, Cabecera.IVA_Incluido))
+      Next
+
+      With Cabecera
+         .Total_Lineas = TotalLineas
+         .Total_Bultos = Bultos
+         .Puntos_Obtenidos = Puntos
+         .Dto_Base = TotalLineas
+         If .Dto_De_Pct Then .Dto_Total = zDecimales.FPrecioParaTotal(TotalLineas * .Dto_Pct / 100)
+         .Recargo_Base = TotalLineas - .Dto_Total
+         If .Recargo_De_Pct Then .Recargo_Total = zDecimales.FPrecioParaTotal(.Recargo_Base * .Recargo_Pct / 100)
+
+         If .Recargo_Total - .Dto_Total <> 0 AndAlso Dinero.NumeroIvas > 0 Then Dinero.SumarDinero(.Recargo_Total - .Dto_Total)
+         Dinero.OrdenarPorIva()
+
+         Dim Codigos() As Decimal = {0, 0, 0, 0, 0}
+         Dim Ivas() As Decimal = {0, 0, 0, 0, 0}
+         Dim Bases() As Decimal = {0, 0, 0, 0, 0}
+         Dim Cuotas() As Decimal = {0, 0, 0, 0, 0}
+         For i As Integer = 0 To Dinero.NumeroIvas - 1
+            ' More than five rates are added to the fifth slot.
+            Dim k As Integer = Math.Min(i, 4)
+            Codigos(k) = Dinero.Desglose(i).CodigoIva
+            Ivas(k) = Dinero.Desglose(i).Iva
+            Bases(k) += zDecimales.FPrecioParaTotal(Dinero.Desglose(i).ValorBase)
+            Cuotas(k) += zDecimales.FPrecioParaTotal(Dinero.Desglose(i).ValorIva)
+         Next
+         .Codigo_IVA1 = Codigos(0) : .IVA1 = Ivas(0) : .Base1 = Bases(0) : .Importe_IVA1 = Cuotas(0)
+         .Codigo_IVA2 = Codigos(1) : .IVA2 = Ivas(1) : .Base2 = Bases(1) : .Importe_IVA2 = Cuotas(1)
+         .Codigo_IVA3 = Codigos(2) : .IVA3 = Ivas(2) : .Base3 = Bases(2) : .Importe_IVA3 = Cuotas(2)
+         .Codigo_IVA4 = Codigos(3) : .IVA4 = Ivas(3) : .Base4 = Bases(3) : .Importe_IVA4 = Cuotas(3)
+         .Codigo_IVA5 = Codigos(4) : .IVA5 = Ivas(4) : .Base5 = Bases(4) : .Importe_IVA5 = Cuotas(4)
+
+         .Total_Comanda = Bases.Sum() + Cuotas.Sum()
+         .Total_Con_Propina = .Total_Comanda + .Propina
+      End With
+   End Sub
+
+   ''' <summary>
+   ''' The surcharge of the order, as a percentage or a fixed amount; the order is recomputed.
+   ''' </summary>
+   Public Sub AsignarRecargo(ByVal Valor As Decimal, ByVal EsPorcentaje As Boolean)
+      Cabecera.Recargo_De_Pct = EsPorcentaje
+      If EsPorcentaje Then
+         Cabecera.Recargo_Pct = Valor
+      Else
+         Cabecera.Recargo_Pct = 0
+         Cabecera.Recargo_Total = Valor
+      End If
+      TotalizarComanda_Ajustes()
+   End Sub
+
+   ''' <summary>
+   ''' The discount of the order, as a percentage or a fixed amount; the order is recomputed.
+   ''' </summary>
+   Public Sub AsignarDescuento(ByVal Valor As Decimal, ByVal EsPorcentaje As Boolean)
+      Cabecera.Dto_De_Pct = EsPorcentaje
+      If EsPorcentaje Then
+         Cabecera.Dto_Pct = Valor
+      Else
+         Cabecera.Dto_Pct = 0
+         Cabecera.Dto_Total = Valor
+      End If
+      TotalizarComanda_Ajustes()
+   End Sub
+
+   ''' <summary>
+   ''' The surcharge percentage of the room the order moves to.
+   ''' </summary>
+   Public Sub mny(ByVal Porcentaje As Decimal)
+      AsignarRecargo(Porcentaje, True)
+   End Sub
+
+   ''' <summary>
+   ''' The tip of the order; the total with tip is recomputed.
+   ''' </summary>
+   Public Sub [mod](ByVal Propina As Decimal)
+      Cabecera.Propina = Propina
+      Cabecera.Total_Con_Propina = Cabecera.Total_Comanda + Propina
+   End Sub
+
+   ''' <summary>
+   ''' The discount the customer has agreed, as the order's discount percentage.
+   ''' </summary>
+   Private Sub msb(ByVal Porcentaje As Decimal)
+      If Porcentaje <> 0 Then
+         Cabecera.Dto_De_Pct = True
+         Cabecera.Dto_Pct = Porcentaje
+      End If
+   End Sub
+
+   ''' <summary>
+   ''' The number of covers of the order.
+   ''' </summary>
+   Public Sub mqv(ByVal Comensales As Decimal)
+      Cabecera.Comensales = Comensales
+   End Sub
+
+   ''' <summary>
+   ''' The cancellations reference of the order.
+   ''' </summary>
+   Public Sub mrf(ByVal Referencia As Decimal)
+      Cabecera.NumeroReferenciaAnulaciones = Referencia
+   End Sub
+
+   ''' <summary>
+   ''' Copies the customer of another order into this one; a relations code given goes to the lines
+   ''' that have none.
+   ''' </summary>
+   Public Sub mrw(ByVal Codigo As Decimal, ByVal Nombre As String, ByVal NombreFiscalLargo As String, ByVal SubCliente As Decimal, ByVal NombreSubCliente As String,
+                  ByVal Direccion As String, ByVal CP As String, ByVal Poblacion As String, ByVal Provincia As String, ByVal Pais As String, ByVal TelFijo As String,
+                  ByVal TelMovil As String, ByVal Email As String, ByVal CIF As String, ByVal TipoDocumento As Decimal, ByVal PaisResidencia As Integer,
+                  ByVal RelacionesPublicas As Decimal, ByVal ClientePago As Decimal)
+      With Cabecera
+         .Codigo_Cliente = Codigo
+         .Nombre_Cliente = Nombre
+         .Nombre_Fiscal_Largo = NombreFiscalLargo
+         .SubCliente = SubCliente
+         .Nombre_SubCliente = NombreSubCliente
+         .Direccion_Entrega = Direccion
+         .CP_Cliente = CP
+         .Poblacion_Cliente = Poblacion
+         .Provincia_Cliente = Provincia
+         .Pais_Cliente = Pais
+         .Tel_Fijo_Cliente = TelFijo
+         .Tel_Movil_Cliente = TelMovil
+         .Email_Cliente = Email
+         .CIF_Cliente = CIF
+         .TipoDocumento_Cliente = TipoDocumento
+         .PaisResidencia_Cliente = PaisResidencia
+         .Codigo_Cliente_Pago = ClientePago
+      End With
+      If RelacionesPublicas <> 0 Then
+         For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select("RelacionesPublicas = 0")
+            Linea.RelacionesPublicas = RelacionesPublicas
+         Next
+      End If
+   End Sub
+
+   ''' <summary>
+   ''' Copies the marketplace of another order's header.
+   ''' </summary>
+   Public Sub mrz(ByVal Origen As CapaDatos.DsComandas.Comandas_CabeceraRow)
+      Cabecera.Market = Origen.Market
+      Cabecera.MarketName = Origen.MarketName
+      Cabecera.IdMarketplace = Origen.IdMarketplace
+   End Sub
+
+   ''' <summary>
+   ''' The order's description for its document (the header's first note).
+   ''' </summary>
+   Public Sub SetDocumentDescription(ByVal Descripcion As String)
+      Cabecera.Nota_Cabecera1 = If(Descripcion, "")
+   End Sub
+
+   ''' <summary>
+   ''' Appends Linea to the array Lineas (created when it is Nothing).
+   ''' </summary>
+   Public Shared Sub muk(ByRef Lineas() As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      If Lineas Is Nothing Then
+         ReDim Lineas(0)
+      Else
+         ReDim Preserve Lineas(Lineas.Length)
+      End If
+      Lineas(Lineas.Length - 1) = Linea
+   End Sub
+
+   ''' <summary>
+   ''' The last line of sub-table Submesa (every sub-table when it is 0), Nothing when it has none.
+   ''' </summary>
+   Public Function mlq(ByVal Submesa As Integer) As CapaDatos.DsComandas.Comandas_LineasRow
+      Dim Filas() As DataRow = Lin(Tabla.Lineas).Select(FiltroSubmesa(Submesa), "Linea DESC")
+      If Filas.Length = 0 Then Return Nothing
+      Return DirectCast(Filas(0), CapaDatos.DsComandas.Comandas_LineasRow)
+   End Function
+
+   ''' <summary>
+   ''' The number of lines of sub-table Submesa (every sub-table when it is 0).
+   ''' </summary>
+   Public Function mpn(ByVal Submesa As Integer) As Integer
+      Return Lin(Tabla.Lineas).Select(FiltroSubmesa(Submesa)).Length
+   End Function
+
+   Private Shared Function FiltroSubmesa(ByVal Submesa As Integer) As String
+      If Submesa <= 0 Then Return ""
+      Return "Submesa = " & Submesa
+   End Function
+
+   ''' <summary>
+   ''' The highest sub-table number of the order, and how many sub-tables it has.
+   ''' </summary>
+   Public Function mpm() As Integer
+      Dim Maximo As Integer = 0
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select()
+         Maximo = Math.Max(Maximo, Linea.Submesa)
+      Next
+      Return Maximo
+   End Function
+
+   Public ReadOnly Property bcfn As Integer
+      Get
+         Dim Submesas As New HashSet(Of Integer)
+         For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select()
+            Submesas.Add(Linea.Submesa)
+         Next
+         Return Submesas.Count
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the order is split into more than one sub-table.
+   ''' </summary>
+   Public ReadOnly Property bcfm As Boolean
+      Get
+         Return bcfn > 1
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' The order of sub-table Submesa alone: a copy of this order holding only its lines.
+   ''' </summary>
+   Public Function mpp(ByVal Submesa As Integer) As Order2
+      Dim Parte As New Order2(True, True, True, True, True, True, True, True, True)
+      zDatos.CopiaMto(Parte, Me)
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Parte.Lin(Tabla.Lineas).Select("Submesa <> " & Submesa)
+         Parte.mli(Linea)
+      Next
+      Parte.TotalizarComanda_Ajustes()
+      Return Parte
+   End Function
+
+   ''' <summary>
+   ''' Puts back the lines of sub-table Submesa as they are in Parte.
+   ''' </summary>
+   Public Sub mpu(ByVal Submesa As Integer, ByVal Parte As Order2)
+      mpq(Submesa)
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Parte.Lin(Tabla.Lineas).Select()
+         TraspasoRecibirLinea(Parte, Linea, Parte.Cabecera.IVA_Incluido, Linea.Codigo_IVA, Linea.IVA, Submesa)
+      Next
+      TotalizarComanda_Ajustes()
+   End Sub
+
+   ''' <summary>
+   ''' Takes the lines of sub-table Submesa out of the order.
+   ''' </summary>
+   Public Sub mpq(ByVal Submesa As Integer)
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select("Submesa = " & Submesa)
+         mli(Linea)
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' Moves the lines of sub-table Desde (every line when it is -1) to sub-table Hasta.
+   ''' </summary>
+   Public Sub mpt(ByVal Hasta As Integer, ByVal Desde As Integer)
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select(If(Desde < 0, "", "Submesa = " & Desde))
+         Linea.Submesa = Hasta
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' Takes a line out of the order with everything that hangs from it.
+   ''' </summary>
+   Public Sub mli(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      Dim Numero As String = zSQL.Numero(Linea.Linea)
+      For Each t As Tabla In {Tabla.Comentarios, Tabla.Suplementos}
+         If Lin(t) Is Nothing Then Continue For
+         For Each Fila As DataRow In Lin(t).Select("Linea_Comandas = " & Numero)
+            Fila.Delete()
+         Next
+      Next
+      For Each t As Tabla In {Tabla.Menus, Tabla.Fastfood, Tabla.Tratamientos, Tabla.Packs}
+         If Lin(t) Is Nothing Then Continue For
+         For Each Fila As DataRow In Lin(t).Select("Linea_Comanda = " & Numero)
+            Fila.Delete()
+         Next
+      Next
+      If Lin(Tabla.LotesNSerie) IsNot Nothing Then
+         For Each Fila As DataRow In Lin(Tabla.LotesNSerie).Select("Linea = " & Numero)
+            Fila.Delete()
+         Next
+      End If
+      If Linea.RowState <> DataRowState.Detached AndAlso Linea.RowState <> DataRowState.Deleted Then Linea.Delete()
+   End Sub
+
+   ''' <summary>
+   ''' A line of another order received without the kitchen list and line number (see the full
+   ''' form).
+   ''' </summary>
+   Public Sub TraspasoRecibirLinea(ComandaOrigen As Order2, LineaComanda As CapaDatos.DsComandas.Comandas_LineasRow, IvaIncluidoOriginal As Boolean, CodIvaDestino As Decimal, IvaDestino As Decimal, SubmesaDestino As Integer)
+      Dim NumeroLinea As Integer
+      TraspasoRecibirLinea(ComandaOrigen, LineaComanda, IvaIncluidoOriginal, CodIvaDestino, IvaDestino, SubmesaDestino, Nothing, -1D, NumeroLinea)
+   End Sub
+
+   ''' <summary>
+   ''' Adds the payments of another order (Pagos) to this one.
+   ''' </summary>
+   Public Sub mmz(ByVal Pagos As DataTable)
+      If Pagos Is Nothing OrElse Lin(Tabla.Pagos) Is Nothing Then Return
+      For Each Origen As CapaDatos.DsComandas.Comandas_PagosRow In Pagos.Select()
+         Dim Pago As CapaDatos.DsComandas.Comandas_PagosRow = DirectCast(Lin(Tabla.Pagos).NewRow(), CapaDatos.DsComandas.Comandas_PagosRow)
+         zDatos.CopiaDataRow(Pago, Origen)
+         Pago.Tipo = Cabecera.Tipo
+         Pago.Salon_Barra = Cabecera.Salon_Barra
+         Pago.Numero_Referencia = Cabecera.Numero_Referencia
+         Pago.Terminal = Cabecera.Terminal
+         Pago.Linea = MyBase.Lineas_MaximoValorEntero(Tabla.Pagos) + 1
+         Lin(Tabla.Pagos).Rows.Add(Pago)
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' The payments already made (Estado 0).
+   ''' </summary>
+   Public ReadOnly Property PaidAmount As Decimal
+      Get
+         Dim Total As Decimal = 0
+         If Lin(Tabla.Pagos) Is Nothing Then Return 0
+         For Each Pago As CapaDatos.DsComandas.Comandas_PagosRow In Lin(Tabla.Pagos).Select("Estado = 0")
+            Total += Pago.Importe
+         Next
+         Return Total
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True once the order has payments: its document has been started.
+   ''' </summary>
+   Public ReadOnly Property BolDocumIniciado As Boolean
+      Get
+         Return Lin(Tabla.Pagos) IsNot Nothing AndAlso Lin(Tabla.Pagos).Select("Estado = 0").Length > 0
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the payments cover the whole order.
+   ''' </summary>
+   Public ReadOnly Property bcet As Boolean
+      Get
+         Return BolDocumIniciado AndAlso PaidAmount >= Cabecera.Total_Con_Propina
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' The number of lines of the order.
+   ''' </summary>
+   Public ReadOnly Property bcer As Integer
+      Get
+         Return Lin(Tabla.Lineas).Select().Length
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the order holds lines brought by the ordering server, which stay with it.
+   ''' </summary>
+   Public ReadOnly Property bcem As Boolean
+      Get
+         Return Lin(Tabla.Lineas).Select("Jalsavelnda = True").Length > 0
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the order holds parked lines.
+   ''' </summary>
+   Public ReadOnly Property bcfu As Boolean
+      Get
+         Return Lin(Tabla.Lineas).Select("Linea_Aparcada = True").Length > 0
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' Payments still pending (to collect, or refunds), and lines of the kinds that leave something
+   ''' pending: vouchers, deposits, entries, another customer's invoice, returns and recharges.
+   ''' </summary>
+   Public ReadOnly Property HasCashPending As Boolean
+      Get
+         Return Lin(Tabla.Pagos) IsNot Nothing AndAlso Lin(Tabla.Pagos).Select(String.Format("Estado = {0} AND Devolucion = 0", CInt(Tpv.Cobros.EstadosCobros.Pendiente))).Length > 0
+      End Get
+   End Property
+
+   Public ReadOnly Property HasCreditPending As Boolean
+      Get
+         Return Lin(Tabla.Pagos) IsNot Nothing AndAlso Lin(Tabla.Pagos).Select(String.Format("Estado = {0} AND Devolucion <> 0", CInt(Tpv.Cobros.EstadosCobros.Pendiente))).Length > 0
+      End Get
+   End Property
+
+   Public ReadOnly Property HasPendingVouchers As Boolean
+      Get
+         Return Lin(Tabla.Lineas).Select("Tipo_Bono <> 0").Length > 0
+      End Get
+   End Property
+
+   Public ReadOnly Property HasPendingDeposits As Boolean
+      Get
+         Return Lin(Tabla.Lineas).Select("Encargo <> 0").Length > 0
+      End Get
+   End Property
+
+   Public ReadOnly Property HasPendingReservations As Boolean
+      Get
+         Return Lin(Tabla.Lineas).Select("Entrada = True").Length > 0
+      End Get
+   End Property
+
+   Public ReadOnly Property HasPendingInvoices As Boolean
+      Get
+         Return Cabecera.Codigo_Cliente_Pago <> 0
+      End Get
+   End Property
+
+   Public ReadOnly Property HasPendingReturns As Boolean
+      Get
+         Return Lin(Tabla.Lineas).Select("Unidades < 0").Length > 0
+      End Get
+   End Property
+
+   Public ReadOnly Property HasPendingTransfers As Boolean
+      Get
+         Return Lin(Tabla.Lineas).Select("Tipo_Recarga <> 0").Length > 0
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the order holds lots or serial numbers.
+   ''' </summary>
+   Public ReadOnly Property HasBatches As Boolean
+      Get
+         Return Lin(Tabla.LotesNSerie) IsNot Nothing AndAlso Lin(Tabla.LotesNSerie).Select().Length > 0
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the lines carry more VAT rates than a document holds (five).
+   ''' </summary>
+   Public Function HasTooManyVatRates() As Boolean
+      Dim Ivas As New HashSet(Of Decimal)
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select()
+         Ivas.Add(Linea.IVA)
+      Next
+      Return Ivas.Count > 5
+   End Function
+
+   ''' <summary>
+   ''' True when the order holds more lines than a document can take.
+   ''' </summary>
+   Public Function ExcedeLimiteLineas() As Boolean
+      Return Lin(Tabla.Lineas).Select().Length > MaxLineas
+   End Function
+
+   ''' <summary>
+   ''' True when the order has a price type of its own, so the customer's price list is not
+   ''' applied to it.
+   ''' </summary>
+   Public ReadOnly Property TarifaFijada As Boolean
+      Get
+         Return Cabecera.Tipo_Precio_Comanda <> 0
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the order's type has a series of its own (not bar or table).
+   ''' </summary>
+   Public ReadOnly Property TieneSerieTipo As Boolean
+      Get
+         Return Cabecera.Tipo > ModTiposTpv.TiposComanda.Mesa
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the order is marked (Estado 1) to go to the series of pending invoices.
+   ''' </summary>
+   Public ReadOnly Property EsVentaPublica As Boolean
+      Get
+         Return Cabecera.Estado = 1
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' True when the order holds entries.
+   ''' </summary>
+   Public ReadOnly Property TieneEntradas As Boolean
+      Get
+         Return Lin(Tabla.Lineas).Select("Entrada = True").Length > 0
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' The loyalty client of the order and the coupons it applies (the header's discount ids).
+   ''' </summary>
+   Public ReadOnly Property HasLoyalty As Boolean
+      Get
+         Return CodigoLoyalty <> ""
+      End Get
+   End Property
+
+   Public ReadOnly Property CodigoLoyalty As String
+      Get
+         Return Cabecera.LoyaltyClientId.Trim()
+      End Get
+   End Property
+
+   Public ReadOnly Property TieneCupones As Boolean
+      Get
+         Return Cabecera.LoyaltyDiscountsIds.Trim() <> ""
+      End Get
+   End Property
+
+   Public Function ObtenerCupones() As IEnumerable(Of CapaDatosProcesos.Loyalty.Models.Cupon)
+      Dim Cupones As New List(Of CapaDatosProcesos.Loyalty.Models.Cupon)
+      For Each Id As String In Cabecera.LoyaltyDiscountsIds.Split({","c, ";"c}, StringSplitOptions.RemoveEmptyEntries)
+         Cupones.Add(New CapaDatosProcesos.Loyalty.Models.Cupon With {.Id = Id.Trim()})
+      Next
+      Return Cupones
+   End Function
+
+   ''' <summary>
+   ''' The tax of the order (all its VAT amounts).
+   ''' </summary>
+   Public ReadOnly Property informacion_igic_importe As Decimal
+      Get
+         Return Cabecera.Importe_IVA1 + Cabecera.Importe_IVA2 + Cabecera.Importe_IVA3 + Cabecera.Importe_IVA4 + Cabecera.Importe_IVA5
+      End Get
+   End Property
+
+   ''' <summary>
+   ''' Marks the made payments as passed to an invoice.
+   ''' </summary>
+   Public Sub MarcarPagosFacturados()
+      If Lin(Tabla.Pagos) Is Nothing Then Return
+      For Each Pago As CapaDatos.DsComandas.Comandas_PagosRow In Lin(Tabla.Pagos).Select("Estado = 0")
+         Pago.Estado = EstadoPagoFacturado
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' Everything sent to the kitchen has now been printed there: each line and menu with a kitchen
+   ''' printer has its units printed.
+   ''' </summary>
+   Public Sub ConfirmarEnvio()
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select("Imp_Aux <> ''")
+         Linea.Uds_Impre_Cocina = Linea.Unidades
+      Next
+      If Lin(Tabla.Menus) IsNot Nothing Then
+         For Each Menu As CapaDatos.DsComandas.Comandas_MenusRow In Lin(Tabla.Menus).Select("Imp_Aux <> ''")
+            Menu.Uds_Impre_Cocina = Menu.Unidades
+         Next
+      End If
+   End Sub
+
+   ''' <summary>
+   ''' The lines of the order.
+   ''' </summary>
+   Public Function ObtenerTablaLineas() As CapaDatos.DsComandas.Comandas_LineasDataTable
+      Return DirectCast(Lin(Tabla.Lineas), CapaDatos.DsComandas.Comandas_LineasDataTable)
+   End Function
+
+   ''' <summary>
+   ''' The kitchen printers (one character each) of the given lines and menus; their print levels
+   ''' are added to Niveles.
+   ''' </summary>
+   Public Function ObtenerImpresoras(ByVal Claves As List(Of ComandaLines.ClaveLineaComanda), ByVal Niveles As SortedSet(Of Decimal)) As String
+      Dim Impresoras As New System.Text.StringBuilder
+      For Each Clave As ComandaLines.ClaveLineaComanda In Claves
+         Dim Imp As String = ""
+         Dim Nivel As Decimal = 0
+         If Clave.IdLinea = 0 Then
+            For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select("Linea = " & Clave.IdComanda)
+               Imp = Linea.Imp_Aux
+               Nivel = Linea.Nivel_Impresion
+            Next
+         ElseIf Lin(Tabla.Menus) IsNot Nothing Then
+            For Each Menu As CapaDatos.DsComandas.Comandas_MenusRow In Lin(Tabla.Menus).Select(String.Format("Linea_Comanda = {0} AND Linea = {1}", Clave.IdComanda, Clave.IdLinea))
+               Imp = Menu.Imp_Aux
+               Nivel = Menu.Nivel_Impresion
+            Next
+         End If
+         For Each Caracter As Char In If(Imp, "").Trim()
+            If Impresoras.ToString().IndexOf(Caracter) < 0 Then Impresoras.Append(Caracter)
+         Next
+         If If(Imp, "").Trim() <> "" AndAlso Niveles IsNot Nothing Then Niveles.Add(Nivel)
+      Next
+      Return Impresoras.ToString()
+   End Function
+
+   ''' <summary>
+   ''' The comments, supplements, menus, fast food and packs that hang from a line, and the
+   ''' comments of a supplement or a menu.
+   ''' </summary>
+   Public Function mip(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
+      Return DirectCast(Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 0", zSQL.Numero(Linea.Linea)), "Linea"), CapaDatos.DsComandas.Comandas_ComentariosRow())
+   End Function
+
+   Public Function miv(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_SuplementosRow()
+      Return DirectCast(Lin(Tabla.Suplementos).Select(String.Format("Linea_Comandas = {0} AND Suplemento_De_Menu = False AND Tipo_Desglose = 0", zSQL.Numero(Linea.Linea)), "Linea"), CapaDatos.DsComandas.Comandas_SuplementosRow())
+   End Function
+
+   Public Function miw(ByVal Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
+      Return DirectCast(Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 3 AND Linea_Desglose = {1}", zSQL.Numero(Suplemento.Linea_Comandas), zSQL.Numero(Suplemento.Linea)), "Linea"), CapaDatos.DsComandas.Comandas_ComentariosRow())
+   End Function
+
+   Public Function mtj(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_MenusRow()
+      Return DirectCast(Lin(Tabla.Menus).Select("Linea_Comanda = " & zSQL.Numero(Linea.Linea), "Linea"), CapaDatos.DsComandas.Comandas_MenusRow())
+   End Function
+
+   Public Function mtk(ByVal Menu As CapaDatos.DsComandas.Comandas_MenusRow) As CapaDatos.DsComandas.Comandas_ComentariosRow()
+      Return DirectCast(Lin(Tabla.Comentarios).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 1 AND Linea_Desglose = {1}", zSQL.Numero(Menu.Linea_Comanda), zSQL.Numero(Menu.Linea)), "Linea"), CapaDatos.DsComandas.Comandas_ComentariosRow())
+   End Function
+
+   Public Function msz(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_FastfoodRow()
+      Return DirectCast(Lin(Tabla.Fastfood).Select("Linea_Comanda = " & zSQL.Numero(Linea.Linea), "Mitad, Linea"), CapaDatos.DsComandas.Comandas_FastfoodRow())
+   End Function
+
+   Public Function mpd(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_PacksRow()
+      Return DirectCast(Lin(Tabla.Packs).Select("Linea_Comanda = " & zSQL.Numero(Linea.Linea), "Grupo, Linea"), CapaDatos.DsComandas.Comandas_PacksRow())
+   End Function
+
+   ''' <summary>
+   ''' The free supplements of a line, as a table of their own to edit (miu); mix puts the edited
+   ''' table back as the line's supplements, and mja adds one supplement to it. The line and the
+   ''' order are recomputed.
+   ''' </summary>
+   Public Function miu(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As CapaDatos.DsComandas.Comandas_SuplementosDataTable
+      Dim Suplementos As New CapaDatos.DsComandas.Comandas_SuplementosDataTable
+      For Each Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow In Lin(Tabla.Suplementos).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 0", zSQL.Numero(Linea.Linea)), "Linea")
+         Suplementos.ImportRow(Suplemento)
+      Next
+      Return Suplementos
+   End Function
+
+   Public Sub mix(ByVal Suplementos As CapaDatos.DsComandas.Comandas_SuplementosDataTable, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      For Each Suplemento As DataRow In Lin(Tabla.Suplementos).Select(String.Format("Linea_Comandas = {0} AND Tipo_Desglose = 0", zSQL.Numero(Linea.Linea)))
+         Suplemento.Delete()
+      Next
+      If Suplementos IsNot Nothing Then
+         For Each Origen As CapaDatos.DsComandas.Comandas_SuplementosRow In Suplementos.Select()
+            Dim Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow = DirectCast(Lin(Tabla.Suplementos).NewRow(), CapaDatos.DsComandas.Comandas_SuplementosRow)
+            zDatos.CopiaDataRow(Suplemento, Origen)
+            Suplemento.Tipo = Cabecera.Tipo
+            Suplemento.Salon_Barra = Cabecera.Salon_Barra
+            Suplemento.Numero_Referencia = Cabecera.Numero_Referencia
+            Suplemento.Terminal = Cabecera.Terminal
+            Suplemento.Linea_Comandas = Linea.Linea
+            UpdateSupplementTotals(Suplemento)
+            Lin(Tabla.Suplementos).Rows.Add(Suplemento)
+         Next
+      End If
+      RegisterLine(Linea)
+   End Sub
+
+   Public Sub mja(ByVal Suplemento As CapaDatos.DsComandas.Comandas_SuplementosRow, ByVal Suplementos As CapaDatos.DsComandas.Comandas_SuplementosDataTable, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      Suplemento.Linea_Comandas = Linea.Linea
+      Dim Maximo As Decimal = 0
+      For Each Fila As CapaDatos.DsComandas.Comandas_SuplementosRow In Suplementos.Select()
+         Maximo = Math.Max(Maximo, Fila.Linea)
+      Next
+      For Each Fila As CapaDatos.DsComandas.Comandas_SuplementosRow In Lin(Tabla.Suplementos).Select("Linea_Comandas = " & zSQL.Numero(Linea.Linea))
+         Maximo = Math.Max(Maximo, Fila.Linea)
+      Next
+      Suplemento.Linea = Maximo + 1
+      UpdateSupplementTotals(Suplemento)
+      If Suplemento.RowState = DataRowState.Detached Then Suplementos.ImportRow(Suplemento)
+      mix(Suplementos, Linea)
+   End Sub
+
+   ''' <summary>
+   ''' Adds a lot (or a serial number) of Unidades to the line in the order Destino.
+   ''' </summary>
+   Private Sub mow(ByVal Destino As Order2, ByVal Lote As String, ByVal NumeroSerie As String, ByVal Unidades As Decimal, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      If Destino.Lin(Tabla.LotesNSerie) Is Nothing Then Return
+      Dim Fila As CapaDatos.DsComandas.Comandas_LotesNSerieRow = DirectCast(Destino.Lin(Tabla.LotesNSerie).NewRow(), CapaDatos.DsComandas.Comandas_LotesNSerieRow)
+      Fila.Tipo = Destino.Cabecera.Tipo
+      Fila.Salon_Barra = Destino.Cabecera.Salon_Barra
+      Fila.Numero_Referencia = Destino.Cabecera.Numero_Referencia
+      Fila.Terminal = Destino.Cabecera.Terminal
+      Fila.Linea = Linea.Linea
+      Fila.Sublinea = Destino.Lineas_MaximoValorEntero(Tabla.LotesNSerie, "Sublinea") + 1
+      Fila.PLU = Linea.PLU
+      Fila.Unidades = Unidades
+      Fila.Lote = If(Lote, "")
+      Fila.N_Serie = If(NumeroSerie, "")
+      Destino.Lin(Tabla.LotesNSerie).Rows.Add(Fila)
+   End Sub
+
+   ''' <summary>
+   ''' Records the serial numbers typed for a line (separated by commas, semicolons or spaces), one
+   ''' unit each.
+   ''' </summary>
+   Public Sub mot(ByVal Series As String, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow)
+      For Each Serie As String In Series.Split({","c, ";"c, " "c}, StringSplitOptions.RemoveEmptyEntries)
+         mow(Me, "", Serie.Trim(), 1, Linea)
+      Next
+   End Sub
+
+   ''' <summary>
+   ''' False, with Mensaje, when Articulo is not sold on the terminal (neither in the price list
+   ''' Tarifa nor as an article).
+   ''' </summary>
+   Public Function mnk(ByVal Articulo As Decimal, ByVal Unidades As Decimal, ByVal Tasas As PosTerminalConfig, ByVal Tarifa As Decimal, ByRef Mensaje As String) As Boolean
+      If Tasas.rho(Articulo, Tarifa) Is Nothing AndAlso Tasas.rhn(Articulo) Is Nothing Then
+         Mensaje = Articulo.ToString("0")
+         Return False
+      End If
+      Return True
+   End Function
+
+   ''' <summary>
+   ''' True when the order already sold at least as many units of Articulo as a return of Unidades
+   ''' (negative) gives back.
+   ''' </summary>
+   Public Function mra(ByVal Articulo As Decimal, ByVal Unidades As Decimal, ByVal Precio As Decimal) As Boolean
+      Dim Vendidas As Decimal = 0
+      For Each Linea As CapaDatos.DsComandas.Comandas_LineasRow In Lin(Tabla.Lineas).Select("PLU = " & zSQL.Numero(Articulo))
+         Vendidas += Linea.Unidades
+      Next
+      Return Vendidas + Unidades >= 0
+   End Function
+
+   ''' <summary>
+   ''' True when a line that came from dividing or separating a ticket still has its other part in
+   ''' the order.
+   ''' </summary>
+   Public Function mki(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As Boolean
+      Dim Filtro As String = String.Format("PLU = {0} AND Linea <> {1} AND (VieneDeLaDivision = True OR VieneDeLaSeparacion = True)", zSQL.Numero(Linea.PLU), zSQL.Numero(Linea.Linea))
+      Return Lin(Tabla.Lineas).Select(Filtro).Length > 0
+   End Function
+
+   ''' <summary>
+   ''' True when the voucher of the line has elements already used.
+   ''' </summary>
+   Public Function mng(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow) As Boolean
+      Return Linea.Numero_Elemento_Bono > 0
+   End Function
+
+   ''' <summary>
+   ''' True when a line is to be priced again: not a manual price, not an automatic opening line and
+   ''' not a line whose price is kept (Tipo 1).
+   ''' </summary>
+   Private Function mnt(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Nivel As PriceTier, ByVal Precio As Decimal) As Boolean
+      Return Not Linea.Precio_Manual AndAlso Not Linea.Linea_Apertura_Auto AndAlso Linea.Tipo <> 1
+   End Function
+
+   ''' <summary>
+   ''' Prices a line at the customer's agreed price or tariff.
+   ''' </summary>
+   Private Sub mnq(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Contexto As ArticleLineContext, ByVal Documento As SalesDocumentBase,
+                   ByVal Fecha As DateTime, ByVal Tasas As PosTerminalConfig, ByVal Tarifa As Decimal)
+      If Not mnt(Linea, PriceTier.Cliente, Linea.Precio) Then Return
+      Contexto._profileArticle = Tasas.rho(Linea.PLU, Tarifa)
+      Contexto._article = Tasas.rhn(Linea.PLU)
+      Contexto._temporaryPrice = Tasas.roi(Linea.PLU)
+      Contexto._tariff = ArticuloMantenimiento.yhr(Linea.PLU, Documento.PendingAmount)
+      Contexto._agreedPrice = Documento.__ne29486ee54f2209a0bab6d82(Linea.PLU, Fecha)
+      Contexto.qsb()
+      Linea.Precio = Contexto._discountDetails.Precio
+      Linea.Dto1_Pct = Contexto._discountDetails.Dto
+      If Linea.Dto1_Pct <> 0 Then Linea.Dto1_De_Pct = True
+      UpdateLineTotals(Linea)
+   End Sub
+
+   ''' <summary>
+   ''' The key (Tipo, Salon, Mesa, Terminal) of the table order last moved to the bar.
+   ''' </summary>
+   Public Shared PedidoOriginal As Decimal()
+
+   Public Shared Sub RegisterOriginalOrder(ByVal Tipo As ModTiposTpv.TiposComanda, ByVal Salon As Decimal, ByVal Mesa As Decimal, ByVal Terminal As Decimal)
+      PedidoOriginal = New Decimal() {CInt(Tipo), Salon, Mesa, Terminal}
+   End Sub
+#End Region
 
 End Class

@@ -516,8 +516,8 @@ Partial Public Class OrderEntry
                 If TpvAlQueTranferir.Cabecera.Total_Lineas < 0 Then
                     Recargo = Recargo * -1
                 End If
-                TpvAlQueTranferir.mnx(Recargo, Recargo_De_Pct)
-                TpvAlQueTranferir.moa(Dto, Dto_De_Pct)
+                TpvAlQueTranferir.AsignarRecargo(Recargo, Recargo_De_Pct)
+                TpvAlQueTranferir.AsignarDescuento(Dto, Dto_De_Pct)
                 TpvAlQueTranferir.[mod](Propina)
 
 
@@ -554,7 +554,7 @@ Partial Public Class OrderEntry
 
             End If
 
-            TpvAlQueTranferir.mqx()
+            TpvAlQueTranferir.TotalizarComanda_Ajustes()
 
             ' A single selected line shows its reason alone. One rejected line among several shows
             ' its description and reason. More show a list.

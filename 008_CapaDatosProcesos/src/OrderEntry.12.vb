@@ -185,7 +185,7 @@ Partial Public Class OrderEntry
                                                     row.Submesa = subtable
                                                     CopiaDataRowEnTabla(CurrentOrder.Lin(1), row)
                                                 Next
-                                                CurrentOrder.moi()
+                                                CurrentOrder.TotalizarComanda_Ajustes()
                                                 Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
                                                 CurrentOrder.mmz(newOrder.Lin(9))
                                                 ' The sub-table handler is told which sub-table now
@@ -301,7 +301,7 @@ Partial Public Class OrderEntry
                             CurrentOrder.mqr()
                         Else
                             CurrentOrder.mpq(_submesaNumber)
-                            CurrentOrder.moi()
+                            CurrentOrder.TotalizarComanda_Ajustes()
                         End If
                         Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
                         If splitOrders.Length > 0 Then
@@ -379,7 +379,7 @@ Partial Public Class OrderEntry
                                                 Else
                                                     For Each rwLinAct In splitOrder.Lin(1).Select
                                                         Dim row As CapaDatos.DsComandas.Comandas_LineasRow = rwLinAct
-                                                        CurrentOrder.mlo(splitOrder, row, splitOrder.Cabecera.IVA_Incluido, row.Codigo_IVA, row.IVA, row.Submesa)
+                                                        CurrentOrder.TraspasoRecibirLinea(splitOrder, row, splitOrder.Cabecera.IVA_Incluido, row.Codigo_IVA, row.IVA, row.Submesa)
                                                     Next
                                                     Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
                                                 End If
@@ -410,7 +410,7 @@ Partial Public Class OrderEntry
                                                 row.Submesa = subtable
                                                 CopiaDataRowEnTabla(CurrentOrder.Lin(1), row)
                                             Next
-                                            CurrentOrder.moi()
+                                            CurrentOrder.TotalizarComanda_Ajustes()
                                             Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
                                             CurrentOrder.mmz(splitOrder.Lin(9))
                                             If ticketNumbers Is Nothing Then

@@ -404,7 +404,7 @@ Partial Public Class OrderEntry
             End If
 
             ' Called once, after all fast-food, supplement and pack rows are attached to the line.
-            Me.CurrentOrder.mlf(Linea, False)
+            Me.CurrentOrder.RegisterLine(Linea, False)
 
             ' Only for Fidelizar: the document's first discount is applied again through nxf when
             ' the priced line ended up with a different percentage.

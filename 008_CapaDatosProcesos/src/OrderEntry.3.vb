@@ -537,7 +537,7 @@ Partial Public Class OrderEntry
         zDatos.CopiaMtoParaEditar(copia, documento)
 
         Dim cabeceraOriginal As DocumentHeader = DocumentHeader.qcq(documento, _configuration)
-        Dim cabeceraNueva As DocumentHeader = DocumentHeader.qcq(cabeceraOriginal)
+        Dim cabeceraNueva As DocumentHeader = DocumentHeader.Clonar(cabeceraOriginal)
         Dim distribuidor As New PaymentDistributor(BuildPaymentContext(documento, cuentaPuntos, CashDesk))
 
         SetBusy(True)

@@ -750,7 +750,7 @@ Partial Public Class OrderEntry
                         ' three candidates must be compared on this same basis.
                         Dim nPrecioInicio As Decimal = CandidatoInicio2.Result.rsk * (1 - (CandidatoInicio2.Result.rsf / 100))
                         Dim nPrecioInicioPedido As Decimal = CandidatoInicioPedido.Result.rsk * (1 - (CandidatoInicioPedido.Result.rsf / 100))
-                        Dim nPrecioSincro As Decimal = CandidatoSincroFin._discountDetails.qsj * (1 - (CandidatoSincroFin._discountDetails.qsm / 100))
+                        Dim nPrecioSincro As Decimal = CandidatoSincroFin._discountDetails.Precio * (1 - (CandidatoSincroFin._discountDetails.Dto / 100))
 
                         Dim nPrecioMin As Decimal = zRutinas.Min(nPrecioInicio, nPrecioInicioPedido, nPrecioSincro)
                         ' On a tie the checks favour CandidatoInicio2, then CandidatoInicioPedido,

@@ -310,8 +310,8 @@ Partial Public Class OrderEntry
 									lineDiscount = calculator.Result.rsf
 								Else
 									useContext = True
-									linePrice = lineContext._discountDetails.qsj
-									lineDiscount = lineContext._discountDetails.qsm
+									linePrice = lineContext._discountDetails.Precio
+									lineDiscount = lineContext._discountDetails.Dto
 								End If
 
 
@@ -349,7 +349,7 @@ Partial Public Class OrderEntry
 											Else
 												message = Traducs.Traducs.Traduc(17364)
 											End If
-										ElseIf lineContext._discountDetails.qsn Then
+										ElseIf lineContext._discountDetails.ConOferta2 Then
 											message = Traducs.Traducs.Traduc(9142)
 										ElseIf (lineContext._agreedPrice Is Nothing) Then
 											message = Traducs.Traducs.Traduc(9144)
@@ -522,12 +522,12 @@ Partial Public Class OrderEntry
 
 												Else
 
-													' Linea_Oferta is set before mlf registers the line.
+													' Linea_Oferta is set before RegisterLine registers the line.
 													If OfferManager.pva = OrderStatusInfo.OrderStage.Indicado Then
 														newLine.Linea_Oferta = OfferManager.pvg.LineaOferta
 													End If
 
-													CurrentOrder.mlf(newLine, False)
+													CurrentOrder.RegisterLine(newLine, False)
 
 													If articleRow.CodigoAsocBono > Decimal.Zero Then
 														Me.SessionLog.ptm()

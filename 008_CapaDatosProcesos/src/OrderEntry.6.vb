@@ -587,10 +587,10 @@ Partial Public Class OrderEntry
       End If
     End If
 
-    ' Stock control runs only when ppd() is true, and before the row exists, so a refusal here
+    ' Stock control runs only when IsUnitControlActive() is true, and before the row exists, so a refusal here
     ' leaves nothing to undo. For a proportion the check uses the units actually taken from stock:
     ' 2 portions × 0.5 = 1 unit.
-    If DocumentLedger.ppd() Then
+    If DocumentLedger.IsUnitControlActive() Then
       Dim checkUnits As Decimal = units
       Dim message As String = ""
 
@@ -602,13 +602,13 @@ Partial Public Class OrderEntry
       ' main PLU is checked. A warning level of 1 or 2 only shows the message, and 2 then cancels
       ' the line. Any other level asks Yes/No with Yes as the default, and No cancels the line.
       If IsSplit Then
-        DocumentLedger.ppc(auxComboPlu, checkUnits, 0D)
+        DocumentLedger.CheckUnits(auxComboPlu, checkUnits, 0D)
 
-        If DocumentLedger.ppc(message) Then
-          If DocumentLedger.bctg = 1 OrElse DocumentLedger.bctg = 2 Then
+        If DocumentLedger.CheckUnits(message) Then
+          If DocumentLedger.WarningLevel = 1 OrElse DocumentLedger.WarningLevel = 2 Then
             ntg(message, False)
 
-            If DocumentLedger.bctg = 2 Then
+            If DocumentLedger.WarningLevel = 2 Then
               Return Nothing
             End If
           Else
@@ -621,13 +621,13 @@ Partial Public Class OrderEntry
         End If
       End If
 
-      DocumentLedger.ppc(plu, checkUnits, 0D)
+      DocumentLedger.CheckUnits(plu, checkUnits, 0D)
 
-      If DocumentLedger.ppc(message) Then
-        If DocumentLedger.bctg = 1 OrElse DocumentLedger.bctg = 2 Then
+      If DocumentLedger.CheckUnits(message) Then
+        If DocumentLedger.WarningLevel = 1 OrElse DocumentLedger.WarningLevel = 2 Then
           ntg(message, False)
 
-          If DocumentLedger.bctg = 2 Then
+          If DocumentLedger.WarningLevel = 2 Then
             Return Nothing
           End If
         Else

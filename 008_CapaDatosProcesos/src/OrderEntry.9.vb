@@ -389,9 +389,9 @@ Partial Public Class OrderEntry
 
             ' This works on a full copy, so CurrentOrder stays unchanged if the request is
             ' refused. Lines are matched by Linea number in Copia.Lin(1), using a filter such as
-            ' "Linea = 5". After moi() recomputes the copy, a bcfb above Total_Con_Propina refuses
+            ' "Linea = 5". After TotalizarComanda_Ajustes() recomputes the copy, a PaidAmount above Total_Con_Propina refuses
             ' the whole request.
-            If CurrentOrder.bceu Then
+            If CurrentOrder.BolDocumIniciado Then
                 Copia = New Order2(True, True, True, True, True, True, True, True, True)
                 CapaUtil.zDatos.CopiaMto(Copia, CurrentOrder)
                 For Each dr As DsComandas.Comandas_LineasRow In Lineas
@@ -399,8 +399,8 @@ Partial Public Class OrderEntry
                         Fila.Delete()
                     Next
                 Next
-                Copia.moi()
-                If Copia.bcfb > Copia.Cabecera.Total_Con_Propina Then
+                Copia.TotalizarComanda_Ajustes()
+                If Copia.PaidAmount > Copia.Cabecera.Total_Con_Propina Then
                     Mensaje = Traducs.Traducs.Traduc(22457)
                     ' Text 22458 is used for one line. 22459 is appended in both cases.
                     If UnaLinea Then

@@ -27,7 +27,7 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
     If RP Is Nothing AndAlso R Is Nothing Then Return AddOrderItemsCommand.AddOrderItemsStep.PLUInexistente
 
     Dim RL As CapaDatos.DsComandas.Comandas_LineasRow = DirectCast(Cmd.Lin(1).NewRow, CapaDatos.DsComandas.Comandas_LineasRow)
-    Order2.mqi(RL)
+    Order2.InitializeLineRow(RL)
     RL.Tipo = Cmd.Cabecera.Tipo
     RL.Salon_Barra = Cmd.Cabecera.Salon_Barra
     RL.Numero_Referencia = Cmd.Cabecera.Numero_Referencia
@@ -201,7 +201,7 @@ Partial Public Class OrderLineService 'Partial Class de Comandas
 
     ' The row is written again so the invitation changes above are stored.
     Cmd.Escribir_Tabla(RL)
-    Cmd.Rcmd_SetEnLinea2(RL)
+    Cmd.RegisterLine(RL)
     Return AddOrderItemsCommand.AddOrderItemsStep.OK
   End Function
 

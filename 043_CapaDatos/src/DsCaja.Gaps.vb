@@ -1266,6 +1266,27 @@ Partial Public Class DsCaja
                 Me(Me.tableCaja_Arqueo.Empleado_Cierre_T5Column) = value
             End Set
         End Property
+
+        Public Property Turno_Activo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_Arqueo.Turno_ActivoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Turno_Activo' in table 'Caja_Arqueo' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_Arqueo.Turno_ActivoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTurno_ActivoNull() As Boolean
+            Return Me.IsNull(Me.tableCaja_Arqueo.Turno_ActivoColumn)
+        End Function
+
+        Public Sub SetTurno_ActivoNull()
+            Me(Me.tableCaja_Arqueo.Turno_ActivoColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
 
     Public Class Caja_ArqueoRowChangeEvent
@@ -2209,6 +2230,48 @@ Partial Public Class DsCaja
         Public Function IsDescripcionNull() As Boolean
             Return Me.IsNull(Me.tableCaja_SubLineas.DescripcionColumn)
         End Function
+
+        Public Property FechaDocumento_Igual_FechaApunte() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_SubLineas.FechaDocumento_Igual_FechaApunteColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'FechaDocumento_Igual_FechaApunte' in table 'Caja_SubLineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_SubLineas.FechaDocumento_Igual_FechaApunteColumn) = value
+            End Set
+        End Property
+
+        Public Property EnviadoXfusion() As Boolean
+            Get
+                Try 
+                    Return CType(Me(Me.tableCaja_SubLineas.EnviadoXfusionColumn),Boolean)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'EnviadoXfusion' in table 'Caja_SubLineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCaja_SubLineas.EnviadoXfusionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsFechaDocumento_Igual_FechaApunteNull() As Boolean
+            Return Me.IsNull(Me.tableCaja_SubLineas.FechaDocumento_Igual_FechaApunteColumn)
+        End Function
+
+        Public Sub SetFechaDocumento_Igual_FechaApunteNull()
+            Me(Me.tableCaja_SubLineas.FechaDocumento_Igual_FechaApunteColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsEnviadoXfusionNull() As Boolean
+            Return Me.IsNull(Me.tableCaja_SubLineas.EnviadoXfusionColumn)
+        End Function
+
+        Public Sub SetEnviadoXfusionNull()
+            Me(Me.tableCaja_SubLineas.EnviadoXfusionColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
 
     Public Class Caja_SubLineasRowChangeEvent

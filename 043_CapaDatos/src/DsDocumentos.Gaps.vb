@@ -11325,6 +11325,27 @@ Partial Public Class DsDocumentos
                 Me(Me.tableDocumentos_Lineas.RegimenIvaForzadoColumn) = value
             End Set
         End Property
+
+        Public Property Terminal_Albaran() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDocumentos_Lineas.Terminal_AlbaranColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Terminal_Albaran' in table 'Documentos_Lineas' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDocumentos_Lineas.Terminal_AlbaranColumn) = value
+            End Set
+        End Property
+
+        Public Function IsTerminal_AlbaranNull() As Boolean
+            Return Me.IsNull(Me.tableDocumentos_Lineas.Terminal_AlbaranColumn)
+        End Function
+
+        Public Sub SetTerminal_AlbaranNull()
+            Me(Me.tableDocumentos_Lineas.Terminal_AlbaranColumn) = Global.System.Convert.DBNull
+        End Sub
     End Class
 
     Public Class Documentos_LineasRowChangeEvent
@@ -19465,6 +19486,10 @@ Partial Public Class DsDocumentos
     Partial Public Class CodigoCompuestoCalculadoDataTable
         Inherits Global.System.Data.TypedTableBase(Of CodigoCompuestoCalculadoRow)
 
+        Private columnCodigo As Global.System.Data.DataColumn
+
+        Private columnDescripcion As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "CodigoCompuestoCalculado"
@@ -19488,6 +19513,18 @@ Partial Public Class DsDocumentos
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property CodigoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodigo
+            End Get
+        End Property
+
+        Public ReadOnly Property DescripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnDescripcion
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -19514,6 +19551,18 @@ Partial Public Class DsDocumentos
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddCodigoCompuestoCalculadoRow(ByVal Codigo As Decimal, ByVal Descripcion As String) As CodigoCompuestoCalculadoRow
+            Dim rowCodigoCompuestoCalculadoRow As CodigoCompuestoCalculadoRow = CType(Me.NewRow,CodigoCompuestoCalculadoRow)
+            Dim columnValuesArray() As Object = New Object() {Codigo, Descripcion}
+            rowCodigoCompuestoCalculadoRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowCodigoCompuestoCalculadoRow)
+            Return rowCodigoCompuestoCalculadoRow
+        End Function
+
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As CodigoCompuestoCalculadoRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),CodigoCompuestoCalculadoRow)
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As CodigoCompuestoCalculadoDataTable = CType(MyBase.Clone,CodigoCompuestoCalculadoDataTable)
             cln.InitVars
@@ -19525,9 +19574,17 @@ Partial Public Class DsDocumentos
         End Function
 
         Friend Sub InitVars()
+            Me.columnCodigo = MyBase.Columns("Codigo")
+            Me.columnDescripcion = MyBase.Columns("Descripcion")
         End Sub
 
         Private Sub InitClass()
+            Me.columnCodigo = New Global.System.Data.DataColumn("Codigo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodigo)
+            Me.columnDescripcion = New Global.System.Data.DataColumn("Descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnDescripcion)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnCodigo}, true))
+            Me.columnCodigo.AllowDBNull = false
         End Sub
 
         Public Function NewCodigoCompuestoCalculadoRow() As CodigoCompuestoCalculadoRow
@@ -19576,6 +19633,41 @@ Partial Public Class DsDocumentos
             MyBase.New(rb)
             Me.tableCodigoCompuestoCalculado = CType(Me.Table,CodigoCompuestoCalculadoDataTable)
         End Sub
+
+        Public Property Codigo() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableCodigoCompuestoCalculado.CodigoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Codigo' in table 'CodigoCompuestoCalculado' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCodigoCompuestoCalculado.CodigoColumn) = value
+            End Set
+        End Property
+
+        Public Property Descripcion() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableCodigoCompuestoCalculado.DescripcionColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Descripcion' in table 'CodigoCompuestoCalculado' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableCodigoCompuestoCalculado.DescripcionColumn) = value
+            End Set
+        End Property
+
+        Public Function IsDescripcionNull() As Boolean
+            Return Me.IsNull(Me.tableCodigoCompuestoCalculado.DescripcionColumn)
+        End Function
+
+        Public Sub SetDescripcionNull()
+            Me(Me.tableCodigoCompuestoCalculado.DescripcionColumn) = Global.System.Convert.DBNull
+        End Sub
+
     End Class
 
     Public Class CodigoCompuestoCalculadoRowChangeEvent
@@ -20527,6 +20619,20 @@ Partial Public Class DsDocumentos
     Partial Public Class DtCobrosAlbaranesDataTable
         Inherits Global.System.Data.TypedTableBase(Of DtCobrosAlbaranesRow)
 
+        Private columnSerie As Global.System.Data.DataColumn
+
+        Private columnNumero As Global.System.Data.DataColumn
+
+        Private columnLinea As Global.System.Data.DataColumn
+
+        Private columnForma_Pago As Global.System.Data.DataColumn
+
+        Private columnImporte_Pago As Global.System.Data.DataColumn
+
+        Private columnFecha_Pago As Global.System.Data.DataColumn
+
+        Private columnTPV_Pago As Global.System.Data.DataColumn
+
         Public Sub New()
             MyBase.New
             Me.TableName = "DtCobrosAlbaranes"
@@ -20550,6 +20656,48 @@ Partial Public Class DsDocumentos
             Me.Prefix = table.Prefix
             Me.MinimumCapacity = table.MinimumCapacity
         End Sub
+
+        Public ReadOnly Property SerieColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnSerie
+            End Get
+        End Property
+
+        Public ReadOnly Property NumeroColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNumero
+            End Get
+        End Property
+
+        Public ReadOnly Property LineaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Forma_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnForma_Pago
+            End Get
+        End Property
+
+        Public ReadOnly Property Importe_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnImporte_Pago
+            End Get
+        End Property
+
+        Public ReadOnly Property Fecha_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnFecha_Pago
+            End Get
+        End Property
+
+        Public ReadOnly Property TPV_PagoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnTPV_Pago
+            End Get
+        End Property
 
         <Global.System.ComponentModel.Browsable(false)>  _
         Public ReadOnly Property Count() As Integer
@@ -20576,6 +20724,14 @@ Partial Public Class DsDocumentos
             Me.Rows.Add(row)
         End Sub
 
+        Public Overloads Function AddDtCobrosAlbaranesRow(ByVal Serie As String, ByVal Numero As Decimal, ByVal Linea As Decimal, ByVal Forma_Pago As Decimal, ByVal Importe_Pago As Decimal, ByVal Fecha_Pago As Date, ByVal TPV_Pago As Decimal) As DtCobrosAlbaranesRow
+            Dim rowDtCobrosAlbaranesRow As DtCobrosAlbaranesRow = CType(Me.NewRow,DtCobrosAlbaranesRow)
+            Dim columnValuesArray() As Object = New Object() {Serie, Numero, Linea, Forma_Pago, Importe_Pago, Fecha_Pago, TPV_Pago}
+            rowDtCobrosAlbaranesRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowDtCobrosAlbaranesRow)
+            Return rowDtCobrosAlbaranesRow
+        End Function
+
         Public Overrides Function Clone() As Global.System.Data.DataTable
             Dim cln As DtCobrosAlbaranesDataTable = CType(MyBase.Clone,DtCobrosAlbaranesDataTable)
             cln.InitVars
@@ -20587,9 +20743,30 @@ Partial Public Class DsDocumentos
         End Function
 
         Friend Sub InitVars()
+            Me.columnSerie = MyBase.Columns("Serie")
+            Me.columnNumero = MyBase.Columns("Numero")
+            Me.columnLinea = MyBase.Columns("Linea")
+            Me.columnForma_Pago = MyBase.Columns("Forma_Pago")
+            Me.columnImporte_Pago = MyBase.Columns("Importe_Pago")
+            Me.columnFecha_Pago = MyBase.Columns("Fecha_Pago")
+            Me.columnTPV_Pago = MyBase.Columns("TPV_Pago")
         End Sub
 
         Private Sub InitClass()
+            Me.columnSerie = New Global.System.Data.DataColumn("Serie", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnSerie)
+            Me.columnNumero = New Global.System.Data.DataColumn("Numero", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumero)
+            Me.columnLinea = New Global.System.Data.DataColumn("Linea", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnLinea)
+            Me.columnForma_Pago = New Global.System.Data.DataColumn("Forma_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnForma_Pago)
+            Me.columnImporte_Pago = New Global.System.Data.DataColumn("Importe_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnImporte_Pago)
+            Me.columnFecha_Pago = New Global.System.Data.DataColumn("Fecha_Pago", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFecha_Pago)
+            Me.columnTPV_Pago = New Global.System.Data.DataColumn("TPV_Pago", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnTPV_Pago)
         End Sub
 
         Public Function NewDtCobrosAlbaranesRow() As DtCobrosAlbaranesRow
@@ -20638,6 +20815,154 @@ Partial Public Class DsDocumentos
             MyBase.New(rb)
             Me.tableDtCobrosAlbaranes = CType(Me.Table,DtCobrosAlbaranesDataTable)
         End Sub
+
+        Public Property Serie() As String
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtCobrosAlbaranes.SerieColumn),String)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Serie' in table 'DtCobrosAlbaranes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtCobrosAlbaranes.SerieColumn) = value
+            End Set
+        End Property
+
+        Public Property Numero() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtCobrosAlbaranes.NumeroColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Numero' in table 'DtCobrosAlbaranes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtCobrosAlbaranes.NumeroColumn) = value
+            End Set
+        End Property
+
+        Public Property Linea() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtCobrosAlbaranes.LineaColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Linea' in table 'DtCobrosAlbaranes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtCobrosAlbaranes.LineaColumn) = value
+            End Set
+        End Property
+
+        Public Property Forma_Pago() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtCobrosAlbaranes.Forma_PagoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Forma_Pago' in table 'DtCobrosAlbaranes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtCobrosAlbaranes.Forma_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Property Importe_Pago() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtCobrosAlbaranes.Importe_PagoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Importe_Pago' in table 'DtCobrosAlbaranes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtCobrosAlbaranes.Importe_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Property Fecha_Pago() As Date
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtCobrosAlbaranes.Fecha_PagoColumn),Date)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'Fecha_Pago' in table 'DtCobrosAlbaranes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtCobrosAlbaranes.Fecha_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Property TPV_Pago() As Decimal
+            Get
+                Try 
+                    Return CType(Me(Me.tableDtCobrosAlbaranes.TPV_PagoColumn),Decimal)
+                Catch e As Global.System.InvalidCastException
+                    Throw New Global.System.Data.StrongTypingException("The value for column 'TPV_Pago' in table 'DtCobrosAlbaranes' is DBNull.", e)
+                End Try
+            End Get
+            Set
+                Me(Me.tableDtCobrosAlbaranes.TPV_PagoColumn) = value
+            End Set
+        End Property
+
+        Public Function IsSerieNull() As Boolean
+            Return Me.IsNull(Me.tableDtCobrosAlbaranes.SerieColumn)
+        End Function
+
+        Public Sub SetSerieNull()
+            Me(Me.tableDtCobrosAlbaranes.SerieColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsNumeroNull() As Boolean
+            Return Me.IsNull(Me.tableDtCobrosAlbaranes.NumeroColumn)
+        End Function
+
+        Public Sub SetNumeroNull()
+            Me(Me.tableDtCobrosAlbaranes.NumeroColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsLineaNull() As Boolean
+            Return Me.IsNull(Me.tableDtCobrosAlbaranes.LineaColumn)
+        End Function
+
+        Public Sub SetLineaNull()
+            Me(Me.tableDtCobrosAlbaranes.LineaColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsForma_PagoNull() As Boolean
+            Return Me.IsNull(Me.tableDtCobrosAlbaranes.Forma_PagoColumn)
+        End Function
+
+        Public Sub SetForma_PagoNull()
+            Me(Me.tableDtCobrosAlbaranes.Forma_PagoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsImporte_PagoNull() As Boolean
+            Return Me.IsNull(Me.tableDtCobrosAlbaranes.Importe_PagoColumn)
+        End Function
+
+        Public Sub SetImporte_PagoNull()
+            Me(Me.tableDtCobrosAlbaranes.Importe_PagoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsFecha_PagoNull() As Boolean
+            Return Me.IsNull(Me.tableDtCobrosAlbaranes.Fecha_PagoColumn)
+        End Function
+
+        Public Sub SetFecha_PagoNull()
+            Me(Me.tableDtCobrosAlbaranes.Fecha_PagoColumn) = Global.System.Convert.DBNull
+        End Sub
+
+        Public Function IsTPV_PagoNull() As Boolean
+            Return Me.IsNull(Me.tableDtCobrosAlbaranes.TPV_PagoColumn)
+        End Function
+
+        Public Sub SetTPV_PagoNull()
+            Me(Me.tableDtCobrosAlbaranes.TPV_PagoColumn) = Global.System.Convert.DBNull
+        End Sub
+
     End Class
 
     Public Class DtCobrosAlbaranesRowChangeEvent
