@@ -22,6 +22,27 @@ Public Class CashierSession
     ''' </summary>
     Public _isClosed As Boolean
 
+    ''' <summary>
+    ''' The document whose payments open the drawer, and the terminal session it belongs to.
+    ''' </summary>
+    Public _document As DocumentoVenta
+    Public _owner As OrderEntry
+
+    ''' <summary>
+    ''' A drawer session for the payments of Documento (Nothing: the drawer opens with no sale),
+    ''' taken on the terminal of Entrada; it is open while the drawer is.
+    ''' </summary>
+    Public Sub New(ByVal Documento As DocumentoVenta, ByVal Entrada As OrderEntry)
+        _document = Documento
+        _owner = Entrada
+        _isOpen = True
+        If Documento IsNot Nothing AndAlso Documento.HayDatos() Then
+            _terminalId = CInt(Documento.Cabecera.Terminal)
+            _cashierId = CInt(Documento.Cabecera.Empleado_Cierre)
+            _openingAmount = Documento.Cabecera.Total_Con_Propina
+        End If
+    End Sub
+
     Public Enum SessionMode As Integer
         SessionModeZero = 0
         SessionModeOne = 1

@@ -45,5 +45,6 @@ Public Class ClientDbDocument
         ManualTaxAmount = Valor(Cliente, "ClienteDePago_EnTicketsPendientes", 0D)
         CreditLimit = Valor(Cliente, "Imp_Max_Credito", 0D)
         PendingAmount = Valor(Cliente, "Tarifa_Cliente", 0D)
+        BalanceAmount = Valor(Cliente, "Perfil_Plus", 0D)
     End Sub
 End Class

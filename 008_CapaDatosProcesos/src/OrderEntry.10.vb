@@ -36,7 +36,7 @@ Partial Public Class OrderEntry
     Public Event StringList As StringListHandler
     Public Event TextNotify As TextNotifyHandler
     Public Event Pulse As PulseHandler
-    Public Event Loyalty As LoyaltyHandler
+    Public Event LoyaltyRequested As LoyaltyHandler
     Public Event State As StateHandler
     Public Event IndexedAmount As IndexedAmountHandler
     Public Event FullSale As FullSaleHandler
@@ -157,19 +157,19 @@ Partial Public Class OrderEntry
                     End If
                     ' Any Credito, Habitacion, Vale or Cheque payment on the original blocks the
                     ' refund.
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Credito, document, 0D) > 0 Then
+                    If CountSpecialPayments(CapaUtil.ModTiposTpv.TiposFPEspeciales.Credito, document, 0D) > 0 Then
                         MessageBoxError(Traducs.Traducs.Traduc(9326), False, False)
                         Return
                     End If
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Habitacion, document, 0D) > 0 Then
+                    If CountSpecialPayments(CapaUtil.ModTiposTpv.TiposFPEspeciales.Habitacion, document, 0D) > 0 Then
                         MessageBoxError(Traducs.Traducs.Traduc(9327), False, False)
                         Return
                     End If
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Vale, document, 0D) > 0 Then
+                    If CountSpecialPayments(CapaUtil.ModTiposTpv.TiposFPEspeciales.Vale, document, 0D) > 0 Then
                         MessageBoxError(Traducs.Traducs.Traduc(9328), False, False)
                         Return
                     End If
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Cheque, document, 0D) > 0 Then
+                    If CountSpecialPayments(CapaUtil.ModTiposTpv.TiposFPEspeciales.Cheque, document, 0D) > 0 Then
                         MessageBoxError(Traducs.Traducs.Traduc(9329), False, False)
                         Return
                     End If
@@ -181,7 +181,7 @@ Partial Public Class OrderEntry
                     Dim cardState As CardPaymentService.CardTransactionState = CardPaymentService.CardTransactionState.Ninguna
                     Dim cardCode As Decimal = 0D
                     Dim cardBalance As Decimal = 0D
-                    If oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Monedero, document, cardBalance) <> 0 Then
+                    If CountSpecialPayments(CapaUtil.ModTiposTpv.TiposFPEspeciales.Monedero, document, cardBalance) <> 0 Then
                         If CapaUtil.zClsAplicacion.EstoyDesconectado Then
                             MessageBoxError(Traducs.Traducs.Traduc(9332), False, False)
                             Return
@@ -192,7 +192,7 @@ Partial Public Class OrderEntry
                         ' and cardCode, as the handler leaves them, feed CardPaymentService.ajyq
                         ' after the credit note is generated. This runs before the warning prompt
                         ' and the series checks below.
-                        Dim cardHandler As CardOperationHandler = njh
+                        Dim cardHandler As CardOperationHandler = _cardOperationRequested
                         If cardHandler IsNot Nothing Then
                             cardHandler.Invoke(cardState, cardCode, 0D, cancelled, CardPaymentService.CardRequestKind.Devolucion, _configuration.TerminalSettings.Numero_Identificacion_Local)
                         End If
@@ -219,7 +219,7 @@ Partial Public Class OrderEntry
                     Dim serials As New List(Of Decimal)()
                     ' When ool returns False nothing further is done. serials, as ool fills it, is
                     ' passed to SerialNumberRegistry after saving.
-                    If ool(serials, document, False) Then
+                    If CollectSerialNumbers(serials, document, False) Then
                         Dim hangers As New CapaDatos.DsGuardarropaTPV.PerchaDataTable()
                         ' Hangers are looked up only when the original is from the current session
                         ' date. Otherwise the empty table is still passed to PerchaWriter.qql
@@ -254,19 +254,19 @@ Partial Public Class OrderEntry
                             MessageBoxError(String.Format(Traducs.Traducs.Traduc(21946), header.DocumentSeries), False, False)
                             Return
                         End If
-                        If Not okh(document, creditSeries) Then
+                        If Not ValidateCreditSeries(document, creditSeries) Then
                             MessageBoxError(String.Format(Traducs.Traducs.Traduc(9384), _configuration.TerminalDescription), False, False)
                             Return
                         End If
                         Dim authorization As String = ""
                         ' okj must succeed. The authorization it fills is passed to
                         ' GenerarAbonoConLineas.
-                        If okj(1, authorization) Then
+                        If RequestReason(1, authorization) Then
                             Dim cardReference As String = ""
                             If header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.Tarjeta) OrElse header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.TarjetaManual) Then
                                 ' docType can never be Abono here, because credit notes were
                                 ' rejected above, so ota always receives False.
-                                If Not ota(creditSeries, docType = CapaUtil.ModTiposTpv.TiposDocumento.Abono, cardDocumentNumber) Then
+                                If Not ReserveReferenceNumber(creditSeries, docType = CapaUtil.ModTiposTpv.TiposDocumento.Abono, cardDocumentNumber) Then
                                     Return
                                 End If
                                 cardReference = DocumentoVenta.NumeroDocumento(creditSeries, cardDocumentNumber)
@@ -275,7 +275,7 @@ Partial Public Class OrderEntry
                             ' original Referencia_Visa. No lets the user pick another payment
                             ' method. Cancel is the default and stops the refund. With several
                             ' card payments the user must always pick a method.
-                            Dim cardCount As Integer = oue(CapaUtil.ModTiposTpv.TiposFPEspeciales.Tarjeta, document, cardAmount)
+                            Dim cardCount As Integer = CountSpecialPayments(CapaUtil.ModTiposTpv.TiposFPEspeciales.Tarjeta, document, cardAmount)
                             If cardCount >= 1 Then
                                 If cardCount = 1 Then
                                     Dim answer As DialogResult = MessageBoxPregunta(String.Format(Traducs.Traducs.Traduc(21085), CapaUtil.zDecimales.bDecPrecioParaTotal(cardAmount)), MessageBoxButtons.YesNoCancel, MessageBoxIcon.Question, DialogResult.Cancel)
@@ -283,8 +283,8 @@ Partial Public Class OrderEntry
                                         If answer <> DialogResult.No Then
                                             Return
                                         End If
-                                        ntf(Traducs.Traducs.Traduc(21084), False)
-                                        Dim detail As ReportTotals.ReportTotalsDetail = nmq(True)
+                                        MostrarAviso(Traducs.Traducs.Traduc(21084), False)
+                                        Dim detail As ReportTotals.ReportTotalsDetail = ObtenerTotalesInforme(True)
                                         Dim paymentMethods As CapaDatos.DsParametrosTpv.FormasDePagoDataTable = _configuration.rlf(detail)
                                         Dim selectedMethod As CapaDatos.DsParametrosTpv.FormasDePagoRow = Nothing
                                         ' cancelSelection starts as True, so without a
@@ -302,10 +302,10 @@ Partial Public Class OrderEntry
                                         header.qcq(CapaUtil.ModTiposTpv.TiposFPEspeciales.Tarjeta, selectedMethod)
                                     Else
                                         Dim paymentLines As List(Of PaymentMethodAmount) = header.Lines
-                                        Dim cardLine As PaymentMethodAmount = paymentLines.Find(AddressOf PredicateCache.Instance.plk)
+                                        Dim cardLine As PaymentMethodAmount = paymentLines.Find(AddressOf EsLineaTarjeta)
                                         ' When there is no card line, or the line has no method,
                                         ' the refund ends without a message.
-                                        If cardLine Is Nothing OrElse cardLine._paymentMethod Is Nothing Then
+                                        If cardLine._paymentMethod Is Nothing Then
                                             Return
                                         End If
                                         If Not oss(document.Cabecera.Referencia_Visa, cardReference, cardLine._paymentMethod, cardLine._amount) Then
@@ -313,8 +313,8 @@ Partial Public Class OrderEntry
                                         End If
                                     End If
                                 ElseIf cardCount > 1 Then
-                                    ntf(Traducs.Traducs.Traduc(21521) & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(21084), False)
-                                    Dim totalsDetail As ReportTotals.ReportTotalsDetail = nmq(True)
+                                    MostrarAviso(Traducs.Traducs.Traduc(21521) & vbCrLf & vbCrLf & Traducs.Traducs.Traduc(21084), False)
+                                    Dim totalsDetail As ReportTotals.ReportTotalsDetail = ObtenerTotalesInforme(True)
                                     Dim methods As CapaDatos.DsParametrosTpv.FormasDePagoDataTable = _configuration.rlf(totalsDetail)
                                     Dim chosenMethod As CapaDatos.DsParametrosTpv.FormasDePagoRow = Nothing
                                     Dim cancelChoice As Boolean = True
@@ -354,9 +354,9 @@ Partial Public Class OrderEntry
                                     ' sets cashHandled, and only that path can stop the refund.
                                     If cashTotal <> 0D Then
                                         If cashTotal > 0D Then
-                                            Dim drawerHandler = mww
+                                            Dim drawerHandler = _cashMachineHandler
                                             If drawerHandler IsNot Nothing Then
-                                                drawerHandler.Invoke(cashTotal, methodCode, paidAmount, deliveredAmount, changeAmount, Perifericos.HAL_CajonAutomatico.OrigenTransaccion.Devolucion, CashDesk)
+                                                drawerHandler.Invoke(cashTotal, methodCode, paidAmount, deliveredAmount, changeAmount, Perifericos.HAL_CajonAutomatico.OrigenTransaccion.Abono, CurrentWaiter)
                                             End If
                                         Else
                                             Dim hasCashMethod As Boolean = _configuration.PaymentMethod3 IsNot Nothing
@@ -371,9 +371,9 @@ Partial Public Class OrderEntry
                             Dim creditNumber As Decimal = 0D
                             ' osy supplies the credit note number and whether a copy is printed.
                             ' If it returns False nothing is created.
-                            If osy(creditSeries, header.DocumentType = CapaUtil.ModTiposTpv.TiposDocumento.Abono, creditNumber, printCopy, False) Then
+                            If ReserveDocumentNumber(creditSeries, header.DocumentType = CapaUtil.ModTiposTpv.TiposDocumento.Abono, creditNumber, printCopy, False) Then
                                 Dim creditNote As New DocumentoVenta(True, True, True, True, True, True, True, True)
-                                Dim errorText As String = creditNote.GenerarAbonoConLineas(document, header, creditSeries, creditNumber, _sessionDate, TerminalId, authorization, CashDesk.Codigo, cashHandled, refundCash, _configuration.PaymentMethod3.Codigo, refundCashCode, paidAmount, deliveredAmount, changeAmount)
+                                Dim errorText As String = creditNote.GenerarAbonoConLineas(document, header, creditSeries, creditNumber, _sessionDate, TerminalId, authorization, CurrentWaiter.Codigo, cashHandled, refundCash, _configuration.PaymentMethod3.Codigo, refundCashCode, paidAmount, deliveredAmount, changeAmount)
                                 ' A non-empty error text stops the refund before anything is
                                 ' saved.
                                 If errorText <> "" Then
@@ -384,7 +384,7 @@ Partial Public Class OrderEntry
                                 ' and the credit note total is exactly zero.
                                 If Not (AppConfig.SessionSettings.atfe And creditNote.Cabecera.Total_Con_Propina = 0D) Then
                                     Dim session As New CashierSession(creditNote, Me)
-                                    nmg(True, session)
+                                    OpenCashDrawer(True, session)
                                 End If
                                 ' This runs only when loyalty is on and the customer code is above
                                 ' zero. Delivery credit notes use ClientEditor and all others use
@@ -453,7 +453,7 @@ Partial Public Class OrderEntry
                                 ' the type of the same name. A print failure is only reported
                                 ' through ntg, and the refund carries on.
                                 If Not Global.TicketPrinter.ahgt(creditNote, document, _configuration, printError) Then
-                                    ntg(Traducs.Traducs.Traduc(16138) & vbCrLf & vbCrLf & printError, False)
+                                    MostrarAviso(Traducs.Traducs.Traduc(16138) & vbCrLf & vbCrLf & printError, False)
                                 End If
                                 TicketPrinter.agzx(creditNote.Cabecera.Tipo, creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Cambio)
                                 If printCopy Then
@@ -484,12 +484,12 @@ Partial Public Class OrderEntry
                                 ' No. Other document types always go to nog.
                                 If creditType = CapaUtil.ModTiposTpv.TiposDocumento.Ticket OrElse creditType = CapaUtil.ModTiposTpv.TiposDocumento.FacturaSimplificada Then
                                     If _configuration.TerminalSettings.Imprimir_Ticket OrElse MessageBoxPregunta(Traducs.Traducs.Traduc(13257), MessageBoxButtons.YesNo, DialogResult.No) = DialogResult.Yes Then
-                                        nog(creditNote, True, False, False, False, False, False, False)
+                                        PrintDocument(creditNote, True, False, False, False, False, False, False)
                                     End If
                                 Else
-                                    nog(creditNote, True, False, False, False, False, False, False)
+                                    PrintDocument(creditNote, True, False, False, False, False, False, False)
                                 End If
-                                ojy(creditNote)
+                                RegisterDocumentMovements(creditNote)
                                 ' A registration failure is only shown.
                                 If LocalRegister IsNot Nothing Then
                                     Dim registerError As String = ""
@@ -497,14 +497,14 @@ Partial Public Class OrderEntry
                                         MessageBoxError(registerError, False, False)
                                     End If
                                 End If
-                                oui(creditNote)
-                                ouj()
+                                UpdateWebStatus(creditNote)
+                                RefreshPendingItems()
                                 ' Gift credit notes skip CashierNotices. Lin(8) is cast to the
                                 ' payments table type.
                                 If Not creditNote.Cabecera.Regalo Then
                                     CashierNotices.pqw(CType(creditNote.Lin(8), CapaDatos.DsDocumentos.Documentos_PagosDataTable), _configuration, False)
                                 End If
-                                ojl()
+                                RefreshScreen()
                                 Dim totalsHandler As DocumentTotalsHandler = _saleCompleted
                                 If totalsHandler IsNot Nothing Then
                                     totalsHandler.Invoke(CType(CInt(creditNote.Cabecera.Tipo), CapaUtil.ModTiposTpv.TiposDocumento), creditNote.Cabecera.Total_Con_Propina, creditNote.Cabecera.Importe_Entregado, creditNote.Cabecera.Cambio, creditNote.Cabecera.Numero_Articulos)
@@ -566,7 +566,7 @@ Partial Public Class OrderEntry
             End If
             ' profileArticle may be Nothing. Where it exists, its flags take precedence over the
             ' article's. The article itself is required.
-            Dim profileArticle As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = _configuration.rho(articleCode, nrb())
+            Dim profileArticle As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = _configuration.rho(articleCode, GetCurrentPriceList())
             Dim article As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = _configuration.rhn(articleCode)
             If article Is Nothing Then
                 MessageBoxError(Traducs.Traducs.Traduc(9626), False, False)
@@ -630,7 +630,7 @@ Partial Public Class OrderEntry
                 ' text is shown on refusal.
                 If _currentLine.Invitacion Then
                     Dim reason As String = ""
-                    If Not CurrentOrder.mnk(articleCode, 0D, _configuration, nrb(), reason) Then
+                    If Not CurrentOrder.mnk(articleCode, 0D, _configuration, GetCurrentPriceList(), reason) Then
                         MessageBoxError(String.Format(Traducs.Traducs.Traduc(22684), reason), False, False)
                         Return
                     End If

@@ -365,8 +365,8 @@ Partial Public Class OrderEntry
                         End If
 
                         If d_PlazosDeEntrega < 0 Then
-                            slPrecioBasico = _configuration.rhz(Lin2.PLU, nrb())
-                            slTipoIVA = _configuration.ria(Lin2.PLU, nrb())
+                            slPrecioBasico = _configuration.rhz(Lin2.PLU, GetCurrentPriceList())
+                            slTipoIVA = _configuration.ria(Lin2.PLU, GetCurrentPriceList())
                         End If
 
                         TpvAlQueTranferir.TraspasoRecibirLinea(CurrentOrder, Lin2, CurrentOrder.Cabecera.IVA_Incluido, slPrecioBasico, slTipoIVA, Lin, LineasBarra, -1D, LineaWeblinkDestino)
@@ -487,8 +487,8 @@ Partial Public Class OrderEntry
                         End If
                     End If
                     If d_PlazosDeEntrega < 0 Then
-                        slPrecioBasico = _configuration.rhz(Lin2.PLU, nrb())
-                        slTipoIVA = _configuration.ria(Lin2.PLU, nrb())
+                        slPrecioBasico = _configuration.rhz(Lin2.PLU, GetCurrentPriceList())
+                        slTipoIVA = _configuration.ria(Lin2.PLU, GetCurrentPriceList())
                     End If
 
 
@@ -580,7 +580,7 @@ Partial Public Class OrderEntry
             ' Nothing is saved or sent to the kitchen when every selected line was rejected.
             If edTodasLasLineas OrElse DgVentasNormales IsNot Nothing Then
 
-                Monitor.EnviarTraspasoLineas(CurrentOrder, TpvAlQueTranferir, WaiterRow, Lin, LineasBarra.ToArray)
+                Monitor.EnviarTraspasoLineas(CurrentOrder, TpvAlQueTranferir, CurrentWaiter, Lin, LineasBarra.ToArray)
 
                 ' mrf runs only when bcdm holds and no NumeroReferenciaAnulaciones is set.
                 If TpvAlQueTranferir.bcdm And (TpvAlQueTranferir.Cabecera.NumeroReferenciaAnulaciones <= 0) Then

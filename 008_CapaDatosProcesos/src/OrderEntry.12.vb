@@ -7,7 +7,7 @@ Partial Public Class OrderEntry
 
 #Region "Declares"
 
-    Private _totalChangedHandler As zh
+    Private _totalChangedHandler As TotalShownHandler
 
     Private _subtableChangedHandler As IndexActionHandler
 
@@ -42,7 +42,7 @@ Partial Public Class OrderEntry
             Dim surchargeAmount As Decimal
             ' Only order types 0 and 1 are billed in parts.
             If ((_orderType = 0) OrElse (_orderType = 1)) Then
-                If ouk(order) = False Then
+                If ComprobarImporteMaximoComanda(order) = False Then
                     MessageBoxError(String.Format(Traduc(9905) & vbCrLf + vbCrLf + Traduc(22691), zDecimales.bDecPrecioParaTotal(AppState.GeneralParams.ImporteMaximoFacturarComanda)), False, False)
                 ElseIf order.Cabecera.ComandaFacturada_Weblink Then
                     MessageBoxError(Traduc(23155), False, False)
@@ -91,19 +91,19 @@ Partial Public Class OrderEntry
                                 Dim backup As New Order2(False, False, False, False, False, False, False, False, False)
                                 If _orderType = TiposComanda.Comanda Then
                                     backup = New Order2(True, True, True, True, True, True, True, True, True)
-                                    CopiaMto(backup, CurrentOrder)
+                                    zDatos.CopiaMto(backup, CurrentOrder)
                                 End If
                                 ' Reset on every pass. If no handler is attached, it stays True,
                                 ' so the loop ends on the first pass with nothing billed or moved.
                                 bolPuedeRealizarAccion = True
                                 Dim sale As SalesDocumentBase = New AnonymousLoyaltyAccount()
                                 Dim newOrder As New Order2(True, True, True, True, True, True, True, True, True)
-                                Dim addingHandler As LineAddingHandler = niw
+                                Dim addingHandler As LineAddingHandler = _lineAddingHandler
                                 If addingHandler IsNot Nothing Then
                                     addingHandler.Invoke(order, newOrder, doInvoice, linkTables, sale, bolPuedeRealizarAccion, documentType, netAmount, vatAmount, surchargeAmount)
                                 End If
                                 If bolPuedeRealizarAccion Then
-                                    Dim totalHandler As zh = _totalChangedHandler
+                                    Dim totalHandler As TotalShownHandler = _totalChangedHandler
                                     If totalHandler IsNot Nothing Then
                                         totalHandler.Invoke(zDecimales.FPrecioParaTotal(CurrentOrder.Cabecera.Total_Con_Propina), PrepaidAmount)
                                     End If
@@ -137,7 +137,7 @@ Partial Public Class OrderEntry
                                                 ' that case the order is not released or cleared
                                                 ' here.
                                                 If moveLines = False OrElse AppState.GeneralParams.EnSeparacionDeMesas_Tpv <> 1 Then
-                                                    amz.rbx(CurrentOrder.Cabecera.Salon_Barra, CurrentOrder.Cabecera.Numero_Referencia, True)
+                                                    LiberarMesaUnida(CurrentOrder.Cabecera.Salon_Barra, CurrentOrder.Cabecera.Numero_Referencia, True)
                                                     CurrentOrder.mqr()
                                                     nvp(False, False)
                                                 End If
@@ -167,7 +167,7 @@ Partial Public Class OrderEntry
                                                     End If
                                                     newOrder.Grabar(False, True, True, True)
                                                     If linkTables Then owk(CInt(newTable), OrderNumber)
-                                                    If Not isSubtable = True AndAlso order.bcdm = False Then amz.rbx(salon, reference, True)
+                                                    If Not isSubtable = True AndAlso order.bcdm = False Then LiberarMesaUnida(salon, reference, True)
                                                     If Not linkTables Then owy(CInt(newTable), CInt(newOrder.Cabecera.Salon_Barra), True, 0)
                                                 End If
                                             Else
@@ -176,14 +176,14 @@ Partial Public Class OrderEntry
                                                 Dim subtable As Integer = CurrentOrder.mpm + 1
                                                 For Each rwLinAct In newOrder.Lin(1).Select
                                                     Dim row As CapaDatos.DsComandas.Comandas_LineasRow = rwLinAct
-                                                    CopiaDataRow(CurrentOrder.Lin(1).NewRow, row)
+                                                    zDatos.CopiaDataRow(CurrentOrder.Lin(1).NewRow, row)
                                                     ' This is recomputed for each row, because every
                                                     ' copied row raises the maximum. If the highest line
                                                     ' is 7, the copies become 8, 9, and so on, so line
                                                     ' numbers never repeat.
                                                     row.Linea = CurrentOrder.Lineas_MaximoValorEntero(1, "") + 1
                                                     row.Submesa = subtable
-                                                    CopiaDataRowEnTabla(CurrentOrder.Lin(1), row)
+                                                    zDatos.CopiaDataRowEnTabla(CurrentOrder.Lin(1), row)
                                                 Next
                                                 CurrentOrder.TotalizarComanda_Ajustes()
                                                 Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
@@ -201,7 +201,7 @@ Partial Public Class OrderEntry
                                         Else
                                             ' CurrentOrder returns to its state before this pass,
                                             ' and the loop repeats until bcet is set.
-                                            CopiaMto(CurrentOrder, backup)
+                                            zDatos.CopiaMto(CurrentOrder, backup)
                                             Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
                                             CurrentOrder.mmz(newOrder.Lin(9))
                                             If CurrentOrder.bcet = True Then finished = True
@@ -213,8 +213,8 @@ Partial Public Class OrderEntry
                             ' lines.
                             If invoiced OrElse movedLines Then
                                 If invoiced Then
-                                    ouj()
-                                    ojl()
+                                    RefreshPendingItems()
+                                    RefreshScreen()
                                 End If
                                 If invoiced OrElse movedLines Then
                                     If Monitor.__n2ef149c55017fc182f679350() Then Monitor.__nbddb71a2a0af6d29d915a821(monitorKey, kitchenNumber, terminal, salon)
@@ -248,7 +248,7 @@ Partial Public Class OrderEntry
         ' Dividing into tickets applies only to Mostrador orders.
         If order.bcdm AndAlso _orderType = TiposComanda.Mostrador Then
             'REGION VALIDACIONES
-            If ouk(order) = False Then
+            If ComprobarImporteMaximoComanda(order) = False Then
                 MessageBoxError(String.Format(Traduc(9905) & vbCrLf + vbCrLf + Traduc(22691), zDecimales.bDecPrecioParaTotal(AppState.GeneralParams.ImporteMaximoFacturarComanda)), False, False)
             ElseIf order.Cabecera.ComandaFacturada_Weblink Then
                 MessageBoxError(Traduc(23155), False, False)
@@ -290,7 +290,7 @@ Partial Public Class OrderEntry
                     Dim splitOrders(0) As Order2
                     Dim sales(0) As SalesDocumentBase
                     Dim ticketIndexes(0) As Decimal
-                    Dim splitHandler As LinesSplitHandler = niv
+                    Dim splitHandler As LinesSplitHandler = _linesSplitHandler
                     If splitHandler IsNot Nothing Then
                         splitHandler.Invoke(order, splitOrders, doInvoice, linkTables, sales, ticketIndexes, cancelled)
                     End If
@@ -401,14 +401,14 @@ Partial Public Class OrderEntry
                                             ' CurrentOrder was emptied before the tickets were
                                             ' processed, so it is reopened with the current keys
                                             ' before sub-table lines are added to it.
-                                            If CurrentOrder.HayDatos = False Then CurrentOrder.mqn(_orderType, OrderNumber, _tableNumber, TerminalNumber, _sessionDate, TerminalId, nqi, "")
+                                            If CurrentOrder.HayDatos = False Then CurrentOrder.mqn(_orderType, OrderNumber, _tableNumber, TerminalNumber, _sessionDate, TerminalId, nqj(_orderType), "")
                                             For Each rwLinAct In splitOrder.Lin(1).Select
                                                 Dim sourceRow As CapaDatos.DsComandas.Comandas_LineasRow = rwLinAct
                                                 Dim row As CapaDatos.DsComandas.Comandas_LineasRow = CurrentOrder.Lin(1).NewRow
-                                                CopiaDataRow(row, sourceRow)
+                                                zDatos.CopiaDataRow(row, sourceRow)
                                                 row.Linea = CurrentOrder.Lineas_MaximoValorEntero(1, "") + 1
                                                 row.Submesa = subtable
-                                                CopiaDataRowEnTabla(CurrentOrder.Lin(1), row)
+                                                zDatos.CopiaDataRowEnTabla(CurrentOrder.Lin(1), row)
                                             Next
                                             CurrentOrder.TotalizarComanda_Ajustes()
                                             Monitor.__nd920626070a55e8d5189725e(CurrentOrder)
@@ -424,14 +424,14 @@ Partial Public Class OrderEntry
                                 End If
                             Next
                             If invoiced Then
-                                ouj()
-                                ojl()
+                                RefreshPendingItems()
+                                RefreshScreen()
                             End If
                             ' The monitors are updated with the keys read before the split,
                             ' because the source order has been emptied by now.
                             If Monitor.__n2ef149c55017fc182f679350() Then Monitor.__nbddb71a2a0af6d29d915a821(monitorKey, kitchenNumber, terminal, salon)
                             ost(commandType, kitchenNumber, False)
-                            If isSubtable = False AndAlso order.bcdm = False Then amz.rbx(OrderNumber, _tableNumber, True)
+                            If isSubtable = False AndAlso order.bcdm = False Then LiberarMesaUnida(OrderNumber, _tableNumber, True)
                             If ticketNumbers IsNot Nothing AndAlso ticketNumbers.Length > 0 Then
 
                                 Dim ticketList As String
@@ -464,7 +464,7 @@ Partial Public Class OrderEntry
                                             message = String.Format(Traduc(20447), ticketList, lastTicket)
                                         End If
                                 End Select
-                                ntf(message, False)
+                                MostrarAviso(message, False)
                             End If
                             'si completo todas las lineas de todas las comandas las junto en una
                             If isSubtable = True OrElse (AppState.GeneralParams.EnDivisionDeMesas_Tpv = 1 AndAlso order.bcdm) Then

@@ -92,7 +92,7 @@ Partial Public Class OrderEntry
         Dim ArticuloPerfil_AC As CapaDatos.DsPerfilesTpv.Tpv_ArticulosPerfilRow = Nothing
         Dim Tpv_Articulo_AC As CapaDatos.DsParametrosTpv.Tpv_ArticulosRow = Nothing
 
-        ArticuloPerfil = _configuration.rho(PLU, Me.nrb())
+        ArticuloPerfil = _configuration.rho(PLU, Me.GetCurrentPriceList())
         Tpv_Articulo = _configuration.rhn(PLU)
 
         ' The main article must exist in the terminal parameters; without it nothing is added and
@@ -106,7 +106,7 @@ Partial Public Class OrderEntry
         ' auxiliary PLU are present. Both must resolve before any combined state is set up below.
         If Not TipoCombinacionPlus = CapaUtil.ModTiposTpv.CombinacionesPlus.Ninguno AndAlso PLU_Auxiliar_Combinado > 0 Then
 
-            ArticuloPerfil_AC = _configuration.rho(PLU_Auxiliar_Combinado, Me.nrb())
+            ArticuloPerfil_AC = _configuration.rho(PLU_Auxiliar_Combinado, Me.GetCurrentPriceList())
             Tpv_Articulo_AC = _configuration.rhn(PLU_Auxiliar_Combinado)
 
             If Tpv_Articulo_AC Is Nothing Then
@@ -156,16 +156,16 @@ Partial Public Class OrderEntry
                 Case CapaUtil.ModTiposTpv.CombinacionesPlus.Bicomponente
 
                     'Es un Plus de Bicomponente
-                    Me._isSplitActive = True
+                    Me.IsCustomerLinked = True
                     Me.MergeSource = New SummaryTotals
 
                     ' Same pattern as Piezas: on failure pwf() is called without arguments and
-                    ' _isSplitActive is cleared before leaving.
+                    ' IsCustomerLinked is cleared before leaving.
                     If Not Me.MergeSource.pwf(ArticuloPerfil, Tpv_Articulo, LineaDocumento.Departamento_Principal) OrElse _
                     Not Me.MergeSource.pwf(ArticuloPerfil_AC, Tpv_Articulo_AC, LineaDocumento.Departamento_Principal_Aux_Combinado) Then
                         Me.MessageBoxError(Me.MergeSource.bcvl, False, False)
                         Me.MergeSource.pwf()
-                        Me._isSplitActive = False
+                        Me.IsCustomerLinked = False
                         Exit Sub
                     Else
                         'Los componentes del producto combinado pasan a ser el producto que se pide... normal
@@ -316,7 +316,7 @@ Partial Public Class OrderEntry
                     Linea_Fastfood_Dto.Uds_Impre_Cocina = 0
                     ' The breakdown price comes from the terminal's own price source, not from the
                     ' price source chosen by the calculator.
-                    Linea_Fastfood_Dto.Precio_Para_Desglose = _configuration.rhq(_configuration.TerminalCode, Linea_Fastfood_Dto.PLU, Me.nrb())
+                    Linea_Fastfood_Dto.Precio_Para_Desglose = _configuration.rhq(_configuration.TerminalCode, Linea_Fastfood_Dto.PLU, Me.GetCurrentPriceList())
                     Linea_Fastfood_Dto.GUID_Item = CapaUtil.zGUID.VALOR_NULO
                     Linea_Fastfood_Dto.Comprobante_Emitido = False
                     Linea_Fastfood_Dto.Linea_Aparcada = False
@@ -325,7 +325,7 @@ Partial Public Class OrderEntry
                 ' Built after the loop, so the order passed in already holds every copied
                 ' fast-food row for this line.
                 With InfoItemPedidoHandy
-                    Dim Cambiar As New OrderTotals(Me.HandyManager, Me.CurrentOrder, Linea, _configuration, Me.nrb(), .Result.rsh, _configuration.TerminalCode, .Result.rsi, .Result.rsj, .Result.rsp, .Result.rsa)
+                    Dim Cambiar As New OrderTotals(Me.HandyManager, Me.CurrentOrder, Linea, _configuration, Me.GetCurrentPriceList(), .Result.rsh, _configuration.TerminalCode, .Result.rsi, .Result.rsj, .Result.rsp, .Result.rsa)
                     Cambiar.qvg()
                 End With
             End If
@@ -373,13 +373,13 @@ Partial Public Class OrderEntry
                         ' Re-priced from the price source chosen by the calculator. Total = units
                         ' × price through FPrecioParaTotal, e.g. 2 × 1.25 = 2.50 before that
                         ' rounding.
-                        Linea_Pack_Dto.Precio = _configuration.rhq(InfoItemPedidoHandy.Result.rsh, Linea_Pack_Dto.PLU, Me.nrb())
+                        Linea_Pack_Dto.Precio = _configuration.rhq(InfoItemPedidoHandy.Result.rsh, Linea_Pack_Dto.PLU, Me.GetCurrentPriceList())
                         Linea_Pack_Dto.Suplemento = 0
                         Linea_Pack_Dto.Total_Linea = CapaUtil.zDecimales.FPrecioParaTotal(Pack_Linea_Doc.Unidades * Linea_Pack_Dto.Precio)
                     End If
                     Linea_Pack_Dto.SumarPrecio = Pack_Linea_Doc.SumarPrecio
                     Linea_Pack_Dto.Uds_Impre_Cocina = 0
-                    Linea_Pack_Dto.Precio_Para_Desglose = _configuration.rhq(_configuration.TerminalCode, Linea_Pack_Dto.PLU, Me.nrb())
+                    Linea_Pack_Dto.Precio_Para_Desglose = _configuration.rhq(_configuration.TerminalCode, Linea_Pack_Dto.PLU, Me.GetCurrentPriceList())
                     Linea_Pack_Dto.GUID_Item = CapaUtil.zGUID.VALOR_NULO
                     Linea_Pack_Dto.Comprobante_Emitido = False
                     Linea_Pack_Dto.Linea_Aparcada = False

@@ -46,7 +46,7 @@ Partial Public Class OrderEntry
         If AppConfig.PrinterSettings.ComprobarCamarero AndAlso IsReadOnly AndAlso
                 PrinterHolder._printer IsNot Nothing AndAlso
                 Not WaiterPermissions.Obtener(False).CobroLibre Then
-            Dim pAvisoCamarero As String = PrinterHolder._printer.ComprobarCamarero(CInt(WaiterRow.Codigo))
+            Dim pAvisoCamarero As String = PrinterHolder._printer.ComprobarCamarero(CInt(CurrentWaiter.Codigo))
             If pAvisoCamarero <> "" Then
                 MessageBoxError(pAvisoCamarero, False, False)
                 Return False
@@ -381,7 +381,7 @@ Partial Public Class OrderEntry
         ' The counter check is skipped only for native delivery notes. ReservarNumero runs on
         ' every path; when the check was skipped, pNumeroDocumento is still 0.
         If Not AppConfiguration.MotorPOSMenu_Activo() OrElse eTipoDocumentoSerie <> ModTiposTpv.TiposDocumento.AlbaranClientes Then
-            If Not ComprobarContadorSerie(pSerieFacturaAPagos, eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes, pNumeroDocumento) Then
+            If Not ReserveReferenceNumber(pSerieFacturaAPagos, eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes, pNumeroDocumento) Then
                 DeshacerTotalizacion(purd)
                 Return False
             End If
@@ -389,7 +389,7 @@ Partial Public Class OrderEntry
         DocumentoVenta.ReservarNumero(pSerieFacturaAPagos, pNumeroDocumento)
 
         Dim pDistribuidorPagos As New PaymentDistributor(CrearPagos(purd, pMensajesAuxiliaresCruzado, esAbonar, eTipoDocumentoSerie, pNumeroDocumento,
-                                                                   pSerieFacturaAPagos, CajaActiva, pVarios, pVariablesAuxiliaresCalendar.IsFiscal,
+                                                                   pSerieFacturaAPagos, CurrentWaiter, pVarios, pVariablesAuxiliaresCalendar.IsFiscal,
                                                                    Nothing, TicketStatus.Open))
         Dim pDetalleTotales As ReportTotals.ReportTotalsDetail = ObtenerTotalesInforme(True)
         Dim pImporteAux1 As Decimal = 0
@@ -1000,7 +1000,7 @@ Partial Public Class OrderEntry
             pVariablesAuxiliaresCalendar.DocumentNumber = pSerieFactura2
             pVariablesAuxiliaresCalendar.DocumentSeries = pComandaSerie.Item1
             Dim pErrorValidacion As String = AppSettings.ValidarDocumento(pVariablesAuxiliaresCalendar, pComandaSerie.Item2, TerminalNumber, _sessionDate, TerminalId,
-                                                                          pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, CajaActiva.Codigo)
+                                                                          pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, CurrentWaiter.Codigo)
             If pErrorValidacion <> "" Then
                 MessageBoxError(pErrorValidacion, False, False)
                 Return False
@@ -1015,7 +1015,7 @@ Partial Public Class OrderEntry
         For Each pComandaSerie As (String, Order2) In pComandasPorSerie
             Dim pNumero As Decimal = 0
             If Not esDocumentoGestion Then
-                If Not ObtenerSiguienteNumero(pComandaSerie.Item1, eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes, pNumero, pNuevaSerie, False) Then
+                If Not ReserveDocumentNumber(pComandaSerie.Item1, eTipoDocumento = ModTiposTpv.TiposDocumento.AlbaranClientes, pNumero, pNuevaSerie, False) Then
                     Return False
                 End If
             Else
@@ -1031,7 +1031,7 @@ Partial Public Class OrderEntry
                 pVariablesAuxiliaresCalendar.DocumentSeries = pComandaSerie.Item1
                 pVariablesAuxiliaresCalendar.IsReadOnly = pDistribuidorPagos.PagoEnDivisa()
                 Dim pErrorGrabar As String = pDocumento.CreateDocument(pVariablesAuxiliaresCalendar, pComandaSerie.Item2, TerminalNumber, pComandaSerie.Item1, pNumero,
-                                                               _sessionDate, TerminalId, pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, CajaActiva.Codigo,
+                                                               _sessionDate, TerminalId, pMensajesAuxiliaresCruzado, IsHandy, DatosVenta, CurrentWaiter.Codigo,
                                                                pImporteAux1, pImporteAux2, pImporteAux3)
                 ' ComprobarNumero adds a second message when the number itself is inconsistent.
                 If pErrorGrabar <> "" Then
@@ -1112,7 +1112,7 @@ Partial Public Class OrderEntry
                     Next
                     If hayEfectivo Then
                         Dim pSesionCaja As New CashierSession(pDoc.Item2, Me)
-                        AbrirCajon(True, pSesionCaja)
+                        OpenCashDrawer(True, pSesionCaja)
                     End If
                 End If
             End If
@@ -1257,7 +1257,7 @@ Partial Public Class OrderEntry
                 Else
                     pCupones = New List(Of CapaDatosProcesos.Loyalty.Models.Cupon)
                 End If
-                Dim pResultadoLoyalty As (Boolean, String) = Loyalty.RegistrarVenta(CInt(CajaActiva.Codigo), CajaActiva.Nombre, pDoc.Item2, purd.CodigoLoyalty, pCupones)
+                Dim pResultadoLoyalty As (Boolean, String) = Loyalty.RegistrarVenta(CInt(CurrentWaiter.Codigo), CurrentWaiter.Nombre, pDoc.Item2, purd.CodigoLoyalty, pCupones)
                 If Not pResultadoLoyalty.Item1 AndAlso Loyalty.ProviderKind <> LoyaltyProviderBase.ProviderMode.Externo Then
                     MostrarAviso(String.Format(Traducs.Traducs.Traduc(23160), Loyalty.ProviderCode) & vbCrLf & vbCrLf & pResultadoLoyalty.Item2, False)
                     Return False
@@ -1419,17 +1419,17 @@ Partial Public Class OrderEntry
                 ' print data.
                 PrepararImpresion(pDocVenta.Item2, pImpresion, pImporteImpresion, False, False, False, pVariablesAuxiliaresCalendar.IsReserved, False)
                 If pImprimir Then
-                    ScaleLock.FinalizarDocumento(CajaActiva.Codigo, 0)
+                    ScaleLock.FinalizarDocumento(CurrentWaiter.Codigo, 0)
                     ImprimirDocumento(pDocVenta.Item2, pImpresion, pImporteImpresion, True, False, False, False, False)
                     ' TicketYRegalo adds a gift copy. Voucher copies print only for ticket
                     ' formats.
                     If pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.TicketYRegalo Then
-                        ImprimirCopia(pDocVenta.Item2, True, False, False, True, False, False, False)
+                        PrintDocument(pDocVenta.Item2, True, False, False, True, False, False, False)
                     End If
                     If _configuration.DebeImprimirVale(pDocVenta.Item2, pDocVenta.Item2.Cabecera.Hora_Cierre) Then
                         If pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.Ticket OrElse
                                 pVariablesAuxiliaresCalendar.PrintFormat = ModTiposTpv.TiposImpresionDocumentos.TicketYRegalo Then
-                            ImprimirCopia(pDocVenta.Item2, True, False, False, False, False, True, False)
+                            PrintDocument(pDocVenta.Item2, True, False, False, False, False, True, False)
                         End If
                     End If
                 End If
@@ -1487,8 +1487,8 @@ Partial Public Class OrderEntry
                         End If
                     End If
                 Next
-                SerialNumberRegistry.Registrar(pConsumiciones.Consumiciones, pDocVenta.Item2.Cabecera)
-                ControlConsumiciones.Guardar(pConsumiciones, pDocVenta.Item2.Cabecera.Hora_Cierre)
+                SerialNumberRegistry.Registrar(pConsumiciones.ConsumicionesDiscoteca, pDocVenta.Item2.Cabecera)
+                ConsumptionControl.Guardar(pConsumiciones, pDocVenta.Item2.Cabecera.Hora_Cierre)
             End If
 
             CloakroomSettings.ActualizarPerchas(CType(pDocVenta.Item1.Lin(1), DsComandas.Comandas_LineasDataTable), pDocVenta.Item2.Cabecera)
@@ -1600,7 +1600,7 @@ Partial Public Class OrderEntry
                 pSerieDocumento = ""
                 pNumDocumento = 0
             End If
-            ComandasCerradas.Registrar(pDocVenta.Item1, pNumeroDocumentoFinal, pSerieDocumento, pNumDocumento)
+            Monitor.Registrar(pDocVenta.Item1, pNumeroDocumentoFinal, pSerieDocumento, pNumDocumento)
             AppSettingsHolder.Instancia.SyncClients.NotificarDocumento(pDocVenta.Item2.Cabecera.IdWeblink, pDocVenta.Item2.Cabecera.Serie,
                                                                        pDocVenta.Item2.Cabecera.Numero.ToString(),
                                                                        CType(pDocVenta.Item2.Cabecera.Tipo, ModTiposTpv.TiposDocumento))

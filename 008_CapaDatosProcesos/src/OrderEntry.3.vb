@@ -249,7 +249,7 @@ Partial Public Class OrderEntry
         End If
 
         Dim abono As New DocumentoVenta(True, True, True, True, True, True, True, True)
-        Dim errorAbono As String = abono.GenerarAbonoConPagos(documento, cabecera.Lines, serieFinal, NumeroPresupuesto, _sessionDate, TerminalId, motivo, CashDesk.Codigo, impEntregado, impCambio, origenPuntos)
+        Dim errorAbono As String = abono.GenerarAbonoConPagos(documento, cabecera.Lines, serieFinal, NumeroPresupuesto, _sessionDate, TerminalId, motivo, CurrentWaiter.Codigo, impEntregado, impCambio, origenPuntos)
         If errorAbono <> "" Then
             MessageBoxError(errorAbono, False, False)
             Dim errorLiberar As String = ""
@@ -349,7 +349,7 @@ Partial Public Class OrderEntry
         'Si falla el control fiscal se informa pero no se detiene el proceso.
         Dim rsp As String = ""
         If Not Global.TicketPrinter.ahgt(abono, documento, _configuration, rsp) Then
-            ShowNotice(Traduc(16138) & vbCrLf & vbCrLf & rsp, False)
+            MostrarAviso(Traduc(16138) & vbCrLf & vbCrLf & rsp, False)
         End If
 
         TicketPrinter.agzx(abono.Cabecera.Tipo, abono.Cabecera.Total_Con_Propina, abono.Cabecera.Cambio)
@@ -395,7 +395,7 @@ Partial Public Class OrderEntry
 
         RegisterDocumentMovements(abono)
 
-        SendDocuments(New DocumentoVenta() {abono})
+        SincronizarDocumentos(New DocumentoVenta() {abono})
 
         If LocalRegister IsNot Nothing Then
             Dim stmsg As String = ""
@@ -538,7 +538,7 @@ Partial Public Class OrderEntry
 
         Dim cabeceraOriginal As DocumentHeader = DocumentHeader.qcq(documento, _configuration)
         Dim cabeceraNueva As DocumentHeader = DocumentHeader.Clonar(cabeceraOriginal)
-        Dim distribuidor As New PaymentDistributor(BuildPaymentContext(documento, cuentaPuntos, CashDesk))
+        Dim distribuidor As New PaymentDistributor(BuildPaymentContext(documento, cuentaPuntos, CurrentWaiter))
 
         SetBusy(True)
 
@@ -558,11 +558,11 @@ Partial Public Class OrderEntry
         cabeceraNueva.SurchargeAmount = distribuidor.ChangeDue
 
         If cabeceraNueva.SurchargeAmount <> 0 Then
-            puntosNuevos = AmountToPoints(cabeceraNueva.SurchargeAmount)
+            puntosNuevos = CalcularPuntosRegalo(cabeceraNueva.SurchargeAmount)
         End If
 
         If cabeceraOriginal.SurchargeAmount <> 0 Then
-            puntosAnteriores = AmountToPoints(cabeceraOriginal.SurchargeAmount)
+            puntosAnteriores = CalcularPuntosRegalo(cabeceraOriginal.SurchargeAmount)
         End If
 
         cabeceraNueva.IsReadOnly = distribuidor.PagoEnDivisa()
@@ -609,20 +609,20 @@ Partial Public Class OrderEntry
                         documento.Cabecera.Saldo_Tarjeta = CardPaymentService.ajyy(pago.MetaInfo)
                     End If
                 Case TiposFPEspeciales.Cheque
-                    vale = VoucherPayment.rts(pago.MetaInfo)
+                    vale = VoucherPayment.Cargar(pago.MetaInfo)
                     If vale.HayDatos() Then
-                        vale.rtt(documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha, documento.Cabecera.Serie)
+                        vale.AsignarDocumento(documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha, documento.Cabecera.Serie)
                     End If
                 Case TiposFPEspeciales.Easypay
-                    Dim valeCliente As VoucherPayment = VoucherPayment.rts(pago.MetaInfo)
+                    Dim valeCliente As VoucherPayment = VoucherPayment.Cargar(pago.MetaInfo)
                     If valeCliente.HayDatos() Then
-                        valeCliente.rts(documento.Cabecera, vale)
+                        valeCliente.Cargar(documento.Cabecera, vale)
                         vales.Add(valeCliente)
                     End If
                 Case TiposFPEspeciales.Ecashd
-                    ExternalPayment.qip(pago.MetaInfo, documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha, documento.Cabecera.Serie)
+                    ExternalPayment.Procesar(pago.MetaInfo, documento.Cabecera.Tipo, documento.Cabecera.Numero, documento.Cabecera.Terminal, documento.Cabecera.Fecha, documento.Cabecera.Serie)
                 Case TiposFPEspeciales.Dkv
-                    Dim pagoExterno As ExternalPayment = ExternalPayment.qip(pago.MetaInfo)
+                    Dim pagoExterno As ExternalPayment = ExternalPayment.Procesar(pago.MetaInfo)
                     If pagoExterno.HayDatos() Then
                         pagosExternos.Add(pagoExterno)
                     End If
@@ -652,13 +652,13 @@ Partial Public Class OrderEntry
         ' applied. A room charge error is shown as a notice and does not stop the method.
         documento.Grabar(False, True, True, True)
 
-        Dim errorHabitacion As String = ChargeRoom(documento, documento.Cabecera.Num_Habitacion_Hotel, distribuidor.PagosHabitacion())
+        Dim errorHabitacion As String = CargarHabitacion(documento, documento.Cabecera.Num_Habitacion_Hotel, distribuidor.PagosHabitacion())
         If errorHabitacion <> "" Then
-            ShowNotice(errorHabitacion, False)
+            MostrarAviso(errorHabitacion, False)
         End If
 
-        ApplyVoucherPayments(vales)
-        ApplyExternalPayments(pagosExternos)
+        ProcesarVales(vales)
+        ProcesarPagosExternos(pagosExternos)
 
         ' Only payments whose Fecha_Pago equals the session date reach the cashier notices.
         CashierNotices.pqz(CType(copia.Lin(8).Select(String.Format("Fecha_Pago = {0}", zSQL.FechaMem(_sessionDate))), Documentos_PagosRow()), _configuration.rlp(), True)

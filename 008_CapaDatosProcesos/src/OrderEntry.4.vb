@@ -10,7 +10,7 @@ Partial Public Class OrderEntry
 
     Private PendingAmount As Decimal = 0
     Private IsBusy As Boolean = False
-    Private PriceSource As OrderStatusInfo = New OrderStatusInfo()
+    Private OfferManager As OrderStatusInfo = New OrderStatusInfo()
     Private HasSelectedLine As Boolean
     Public ArticleSelection As SalesDocumentBase = New AnonymousLoyaltyAccount()
     Private SelectedIndex As Integer = -1
@@ -238,6 +238,10 @@ Partial Public Class OrderEntry
     Public ReadOnly Property TotalAmount As Decimal
     Public ReadOnly Property PaidAmount As Decimal
     Public ReadOnly Property CurrentSession As PosTerminalConfig
+        Get
+            Return _configuration
+        End Get
+    End Property
 
     ''' <summary>
     ''' Builds a terminal session. Shared state (terminal number, session date, TerminalId,

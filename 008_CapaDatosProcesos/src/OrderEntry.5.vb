@@ -17,7 +17,7 @@ Partial Public Class OrderEntry
 
 	Private Sub AddArticleLine(ByVal articleCode As Decimal, ByVal units As Decimal, ByVal groupLine As Boolean, ByVal price As Decimal, ByVal manualPrice As Boolean, ByVal sizeColorPriceRow As CapaDatos.DsParametrosTpv.Tpv_ArticulosTyCPreciosRow, Optional ByVal keepSeparate As Boolean = False)
 		' The message is formatted with the same 6 as the test, so the two must change together.
-		If bsk.absc() AndAlso IsHandy AndAlso CurrentOrder.bcer >= 6 Then
+		If AppConfiguration.absc() AndAlso IsHandy AndAlso CurrentOrder.bcer >= 6 Then
 			MessageBoxError(String.Format(Traducs.Traducs.Traduc(9115), 6), False, False)
 			Return
 		End If
@@ -45,7 +45,7 @@ Partial Public Class OrderEntry
 
 		If IsPriceLocked Then
 			Dim lockMessage As String = ""
-			If Not CurrentOrder.mnk(articleCode, Decimal.Zero, _configuration, nrb(), lockMessage) Then
+			If Not CurrentOrder.mnk(articleCode, Decimal.Zero, _configuration, GetCurrentPriceList(), lockMessage) Then
 				MessageBoxError(String.Format(Traducs.Traducs.Traduc(22684), lockMessage), False, False)
 				Return
 			End If
@@ -79,7 +79,7 @@ Partial Public Class OrderEntry
 		' Unlike the checks around it, a false pke() only shows a message; the line is still
 		' added.
 		If Not pke() Then
-			Me.ntg(Traducs.Traducs.Traduc(17752), False)
+			Me.MostrarAviso(Traducs.Traducs.Traduc(17752), False)
 		End If
 
 		' A size and colour price row for another article is dropped. The line then takes the path
@@ -88,7 +88,7 @@ Partial Public Class OrderEntry
 			sizeColorPriceRow = Nothing
 		End If
 
-		Dim profileRow As Tpv_ArticulosPerfilRow = _configuration.rho(articleCode, nrb())
+		Dim profileRow As Tpv_ArticulosPerfilRow = _configuration.rho(articleCode, GetCurrentPriceList())
 		Dim articleRow As Tpv_ArticulosRow = _configuration.rhn(articleCode)
 		If articleRow Is Nothing Then
 			If _configuration.PlaysMissingItemSound Then
@@ -105,7 +105,7 @@ Partial Public Class OrderEntry
 
 		Dim tariffRow As Articulos_TarifasFacturRow = Nothing
 		Dim agreedPriceRow As Clientes_PreciosPactadosArticulosRow = Nothing
-		If bsk.abnm() AndAlso Me.ArticleSelection.IsEnabled Then
+		If AppConfiguration.abnm() AndAlso Me.ArticleSelection.IsEnabled Then
 			tariffRow = ArticuloMantenimiento.yhr(articleCode, Me.ArticleSelection.PendingAmount)
 			agreedPriceRow = Me.ArticleSelection.__ne29486ee54f2209a0bab6d82(articleCode, _sessionDate)
 		End If
@@ -226,7 +226,7 @@ Partial Public Class OrderEntry
 			End If
 		End If
 
-		If bsk.abnm() Then
+		If AppConfiguration.abnm() Then
 			' tariffRow and agreedPriceRow are only looked up when ArticleSelection.IsEnabled is
 			' true. Otherwise, in these flows, only a manual price or IsRetail lets the line
 			' through.
@@ -360,10 +360,10 @@ Partial Public Class OrderEntry
 										Return
 									End If
 
-									Dim isCustomerSale As Boolean = bsk.abnm() AndAlso Me.ArticleSelection.IsEnabled AndAlso Not Me.ArticleSelection.IsSettled
+									Dim isCustomerSale As Boolean = AppConfiguration.abnm() AndAlso Me.ArticleSelection.IsEnabled AndAlso Not Me.ArticleSelection.IsSettled
 
 
-									If bsk.abno() AndAlso Not isCustomerSale Then
+									If AppConfiguration.abno() AndAlso Not isCustomerSale Then
 										Dim isHalfPrice As Boolean = False
 										If useContext = True Then
 											isHalfPrice = lineContext._isSplit
@@ -418,7 +418,7 @@ Partial Public Class OrderEntry
 										End If
 
 										If articleRow.CodigoAsocBono > Decimal.Zero AndAlso Me._orderType <> CapaUtil.ModTiposTpv.TiposComanda.LineaTicketEsporadico Then
-											Me.ntf(Traducs.Traducs.Traduc(9154), False)
+											Me.MostrarAviso(Traducs.Traducs.Traduc(9154), False)
 										End If
 									End If
 
@@ -474,7 +474,7 @@ Partial Public Class OrderEntry
 												If AppState.GeneralParams.AvisarEnTpv_StockNegativo AndAlso (Not newLine Is Nothing) AndAlso AppState.GeneralParams.Tipo_Control_Stock = Decimal.One Then
 
 													If Me.obw(articleRow, newLine) Then
-														Me.ntf(Traducs.Traducs.Traduc(14865), False)
+														Me.MostrarAviso(Traducs.Traducs.Traduc(14865), False)
 													End If
 												End If
 

@@ -567,7 +567,7 @@ Partial Public Class OrderEntry
 
     If Not skipPrompts AndAlso Not approximateWeight Then
       ' A False result from the scale cancels the line before any stock check.
-      If Not ScaleLock.VenderPLU(CashDesk.Codigo, isWeight, displayDescription, priceCalculator.Result.rsa, requestWeight,
+      If Not ScaleLock.VenderPLU(CurrentWaiter.Codigo, isWeight, displayDescription, priceCalculator.Result.rsa, requestWeight,
                                  units, tare, isPresetTare, weighedAmount, scaleFlag, _isWeighing, AppConfig.eoy.atim) Then
         Return Nothing
       End If
@@ -576,7 +576,7 @@ Partial Public Class OrderEntry
       ' line.
       weighingId = ScaleLock.IdentificadorPesaje()
 
-      If Not oce(isWeight, description, displayDescription, zDecimales.FUds(units), priceCalculator.Result.rsk,
+      If Not ConfirmarPesada(isWeight, description, displayDescription, zDecimales.FUds(units), priceCalculator.Result.rsk,
                  zDecimales.FPorcentaje(priceCalculator.Result.rsf), priceCalculator.IsEatIn, priceCalculator.IsMixed) Then
         Return Nothing
       End If
@@ -606,7 +606,7 @@ Partial Public Class OrderEntry
 
         If DocumentLedger.CheckUnits(message) Then
           If DocumentLedger.WarningLevel = 1 OrElse DocumentLedger.WarningLevel = 2 Then
-            ntg(message, False)
+            MostrarAviso(message, False)
 
             If DocumentLedger.WarningLevel = 2 Then
               Return Nothing
@@ -625,7 +625,7 @@ Partial Public Class OrderEntry
 
       If DocumentLedger.CheckUnits(message) Then
         If DocumentLedger.WarningLevel = 1 OrElse DocumentLedger.WarningLevel = 2 Then
-          ntg(message, False)
+          MostrarAviso(message, False)
 
           If DocumentLedger.WarningLevel = 2 Then
             Return Nothing
@@ -662,18 +662,18 @@ Partial Public Class OrderEntry
 
     ' A negative value means no forced tax. Any value of 0 or more replaces the article tax code,
     ' with the rate taken from nqg().
-    forcedTaxCode = nqe()
+    forcedTaxCode = IVACocktailsYNoCocktails()
 
     If forcedTaxCode < 0D Then
       line.Codigo_IVA = taxCode
       line.IVA = taxRate
     Else
       line.Codigo_IVA = forcedTaxCode
-      line.IVA = nqg()
+      line.IVA = ObtenerIVACocktails()
     End If
 
-    If CashDesk IsNot Nothing Then
-      line.Empleado = CashDesk.Codigo
+    If CurrentWaiter IsNot Nothing Then
+      line.Empleado = CurrentWaiter.Codigo
     Else
       line.Empleado = 0D
     End If
@@ -864,7 +864,7 @@ Partial Public Class OrderEntry
     line.Submesa = CInt(IIf(_submesaNumber = 0, 1, _submesaNumber))
 
     If line.Invitacion Then
-      line.EmpleadoQueEfectuaLaInvitacion = CashDesk.Codigo
+      line.EmpleadoQueEfectuaLaInvitacion = CurrentWaiter.Codigo
     Else
       line.EmpleadoQueEfectuaLaInvitacion = 0D
     End If

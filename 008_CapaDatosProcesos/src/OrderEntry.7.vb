@@ -175,7 +175,7 @@ Partial Public Class OrderEntry
                                 Listatipos.Add(ModTiposTpv.TiposDocumento.Pickings)
                                 _documentTypeSelector?.Invoke(Listatipos, i)
                             Else
-                                ShowInfoMessage(Traduc(20449), False)
+                                MostrarAviso(Traduc(20449), False)
                                 i = ModTiposTpv.TiposDocumento.Pedidos
                             End If
 
@@ -292,7 +292,7 @@ Partial Public Class OrderEntry
 
                     If _orderType = ModTiposTpv.TiposComanda.Barra Then
                         If Documento.ManualReason.Trim <> "" Then
-                            ShowInfoMessage(Documento.ManualReason, False)
+                            MostrarAviso(Documento.ManualReason, False)
                         End If
 
                         ' An automatic new order is prepared only for an order that was already

@@ -280,10 +280,10 @@ Partial Public Class OrderEntry
             Dim pesadaConfirmada As Boolean = False
             ' If VenderPLU fails, no line is built. The weighing identifier is read straight after
             ' a successful call, before ConfirmarPesada can still cancel the line.
-            If Not ScaleDevice.VenderPLU(CurrentEmployee.Codigo, esPeso, descDisplay, context._discountDetails.PrecioSinRedondear, manualWeight, units, precioBalanza, pesadaConfirmada, pesoBalanza, pesoEstable, _isWeighing, AppConfig.Settings.WeighingOptions) Then
+            If Not ScaleLock.VenderPLU(CurrentWaiter.Codigo, esPeso, descDisplay, context._discountDetails.PrecioSinRedondear, manualWeight, units, precioBalanza, pesadaConfirmada, pesoBalanza, pesoEstable, _isWeighing, AppConfig.Settings.WeighingOptions) Then
                 Return Nothing
             Else
-                numTransaccion = ScaleDevice.IdentificadorPesaje()
+                numTransaccion = ScaleLock.IdentificadorPesaje()
                 If Not ConfirmarPesada(esPeso, descripcion, descDisplay, FUds(units), context._discountDetails.Precio, FPorcentaje(context._discountDetails.Dto), False, context._isFree) Then Return Nothing
                 If _isWeighing Then
                     ' The total shown is units times the unrounded price, e.g. 0.250 × 12.00 =
@@ -342,7 +342,7 @@ Partial Public Class OrderEntry
             linea.Codigo_IVA = codigoIvaForzado
             linea.IVA = ObtenerIVACocktails()
         End If
-        If CurrentEmployee IsNot Nothing Then linea.Empleado = CurrentEmployee.Codigo Else linea.Empleado = 0
+        If CurrentWaiter IsNot Nothing Then linea.Empleado = CurrentWaiter.Codigo Else linea.Empleado = 0
         Dim ahora As Date = Date.Now
         ' The date comes from the order header and the time from the clock. A line added at 00:15
         ' to an order dated the day before keeps the earlier date.
@@ -459,7 +459,7 @@ Partial Public Class OrderEntry
         linea.PLU_Oferta = 0D
         linea.Encargo = 0D
         If Not _isWeighing Then
-            linea.Articulo_De_Peso = If(ScaleDevice.HePesado(), True, pesoAproximado)
+            linea.Articulo_De_Peso = If(ScaleLock.HePesado(), True, pesoAproximado)
         Else
             linea.Articulo_De_Peso = esPeso
         End If
@@ -511,7 +511,7 @@ Partial Public Class OrderEntry
         linea.RegimenIvaForzado = regimenIva
         ' This runs only on the success path. Every earlier Return, including those after a
         ' confirmed weighing, leaves the scale mode as it was.
-        ScaleDevice.InicializaModoPesado()
+        ScaleLock.InicializaModoPesado()
         Return linea
 
     End Function

@@ -10,7 +10,7 @@ Partial Public Class OrderEntry
 #Region "Declaraciones"
     Private _cancelHandler As CancelHandler
     Private _completedHandler As CompletedHandler2
-    Private _linesHandler As LineActionHandler
+    Private _linesHandler As DrawerOpenedHandler
     ''' <summary>
     ''' Called with the offer's department code, its description and the offer units still unsold.
     ''' </summary>
@@ -291,7 +291,7 @@ Partial Public Class OrderEntry
                                     Case 1103
                                         ocz()
                                     Case 1102
-                                        PrinterHolder._printer.__n3cbc013618f307c08d2cbbb3(Nothing, CashDesk, False, False)
+                                        PrinterHolder._printer.__n3cbc013618f307c08d2cbbb3(Nothing, CurrentWaiter, False, False)
                                     Case 1104
                                         oha()
                                     Case 1105
@@ -512,7 +512,7 @@ Partial Public Class OrderEntry
             ' When nothing is cancellable, no prompt is shown and the code goes straight to the
             ' report. Otherwise, if okj(2) returns False, the call ends with nothing cancelled and
             ' no refusal reported.
-            If Anulables Is Nothing OrElse okj(2, MotivoAnulacion) Then
+            If Anulables Is Nothing OrElse RequestReason(2, MotivoAnulacion) Then
                 ' Only when MotivoAnulacion is still empty, the selected lines are searched for
                 ' one with Comprobante_Emitido or kitchen-printed units. Refused lines are
                 ' included in this search.
@@ -522,12 +522,12 @@ Partial Public Class OrderEntry
                             ' A line with Comprobante_Emitido asks okj(4) first, and an empty
                             ' answer falls back to okj(5). A kitchen-only line goes straight to
                             ' okj(5). A False from either ends the call with nothing cancelled.
-                            If LinMotivo.Comprobante_Emitido AndAlso Not okj(4, MotivoEmitido) Then
+                            If LinMotivo.Comprobante_Emitido AndAlso Not RequestReason(4, MotivoEmitido) Then
                                 Return
                             End If
                             MotivoAnulacion = MotivoEmitido
                             If MotivoEmitido = "" Then
-                                If Not okj(5, MotivoCocina) Then
+                                If Not RequestReason(5, MotivoCocina) Then
                                     Return
                                 End If
                                 MotivoAnulacion = MotivoCocina

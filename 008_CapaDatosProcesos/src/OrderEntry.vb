@@ -15,7 +15,7 @@ Imports CapaDatos.DsStocks
 Imports CapaDatos.DsFamilias
 
 <ComponentModel.DefaultProperty("ErrorAlCrear"),
-    ComponentModel.DefaultEvent("Salir")>
+    ComponentModel.DefaultEvent("CloseRequested")>
 Partial Public Class OrderEntry
     Implements IDisposable, IEmisorMensajes, IProveedorDisenyosImpresion
 
@@ -24,7 +24,6 @@ Partial Public Class OrderEntry
     Private CashDrawer As CashDrawer
     Private _selectedWaiter As CapaDatos.DsCamareros.CamarerosRow
     Private InitialCash As Decimal
-    Private _lockRecord As CapaUtil.LockRecord
 
     ''' <summary>
     ''' The order being taken on this terminal.
@@ -134,7 +133,6 @@ Partial Public Class OrderEntry
     Private LicenseKey As LicenseKeyStore
     Private WeightReading As RechargeClient.RechargeResult
     Private Shared LocalRegister As FiscalRegistrar
-    Private _labelCatalog As LabelCatalog
     Friend WithEvents LoyaltyCards As LoyaltyCardService
     Private ShiftProfile As ShiftManager
     Public Shared ListRefresher As PinPadClient
@@ -148,13 +146,13 @@ Partial Public Class OrderEntry
     ''' </summary>
     Public Shared Terminals As Dictionary(Of String, OrderEntry)
     Private WorkGroup As CapaDatos.DsParametrosHandyTPV.GruposTrabajoRow
-    Private _tpvSession As MessageDispatcher
+    Private _tpvSession As New MessageDispatcher
     Private SplitSource As SalesTotals
     Private IsSplit As Boolean
     Private _splitPending As Boolean
     Private _combinedPending As Boolean
     Private MergeSource As SummaryTotals
-    Private _isSplitActive As Boolean
+    Private IsCustomerLinked As Boolean
     Private _mergePending As Boolean
     Private IsPriceLocked As Boolean
     Private ExtraText As String

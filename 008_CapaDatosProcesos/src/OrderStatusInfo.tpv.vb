@@ -2,21 +2,45 @@ Public Class OrderStatusInfo
 
 
     ''' <summary>
-    ''' Stages start at 1. The value 0 matches no stage.
+    ''' The offer mode the sale screen is in (0: none): a special price list, diets, a voucher
+    ''' order being asked for, or an offer indicated with its units and departments (pvg).
     ''' </summary>
     Public Enum OrderStage As Short
-        Pending = 1
-        Sent = 2
-        Preparing = 3
-        Ready = 4
-        Served = 5
-        Paid = 6
-        Closed = 7
+        Ninguno = 0
+        TarifaEspecial = 1
+        Dietas = 2
+        Pedir_Pedido_Vale = 4
+        Indicado = 6
     End Enum
 
+    ''' <summary>
+    ''' The offer indicated: its price type, the units offered and sold, the departments it covers,
+    ''' the line it gives its lines and the text put before their descriptions.
+    ''' </summary>
+    Public Class OfferInfo
+        Public TipoPrecio As Decimal
+        Public UnidadesOferta As Decimal
+        Public UnidadesVendidas As Decimal
+        Public DepartamentosPosibles As New List(Of Decimal)
+        Public LineaOferta As Decimal
+        Public DescripcionOferta As String = ""
+        Public DepartamentoCod As Decimal
+        Public DepartamentoDesc As String = ""
+    End Class
+
+    ''' <summary>
+    ''' The mode, the offer and the main department the offer's lines take.
+    ''' </summary>
+    Public pva As OrderStage = OrderStage.Ninguno
+    Public pvg As New OfferInfo
+    Public pvc As Decimal
+
+    ''' <summary>
+    ''' The units of the offer still to be sold.
+    ''' </summary>
     Public ReadOnly Property ItemCount() As Integer
         Get
-
+            Return CInt(pvg.UnidadesOferta - pvg.UnidadesVendidas)
         End Get
     End Property
 

@@ -214,7 +214,12 @@ Partial Public Class PaymentDistributor
         If Pedido IsNot Nothing AndAlso Pedido.Lin(9) IsNot Nothing Then
             For Each Linea As PaymentLine In _lineas
                 Dim Pago As CapaDatos.DsComandas.Comandas_PagosRow = DirectCast(Pedido.Lin(9).NewRow, CapaDatos.DsComandas.Comandas_PagosRow)
+                Pago.Tipo = Pedido.Cabecera.Tipo
+                Pago.Salon_Barra = Pedido.Cabecera.Salon_Barra
+                Pago.Numero_Referencia = Pedido.Cabecera.Numero_Referencia
+                Pago.Terminal = Pedido.Cabecera.Terminal
                 Pago.Linea = Pedido.Lineas_MaximoValorEntero(9) + 1
+                Pago.Hora = Date.Now
                 Pago.Forma_Pago = Linea.Amount
                 Dim Forma As CashPayment = TryCast(FindPaymentForm(Linea.Amount), CashPayment)
                 Pago.Forma_Pago_Destino = If(Forma IsNot Nothing, Forma.Tendered, Linea.Amount)

@@ -62,6 +62,12 @@ Public MustInherit Class SalesDocumentBase
         End Set
     End Property
 
+    ''' <summary>
+    ''' The customer's own article profile (Perfil_Plus), whose prices the sale takes; 0 when the
+    ''' customer uses the terminal's.
+    ''' </summary>
+    Public Property BalanceAmount As Decimal
+
     Public Property CreditLimit As Decimal
         Get
             Return _creditLimit

@@ -26,5 +26,6 @@ Public Class SdoClientDocument
         TaxAmount = Valor(Cliente, "Codigo_Zona_Envio", 0D)
         ChangeAmount = Valor(Cliente, "Codigo_Calle_Envio", 0D)
         CustomerPostalCode = Valor(Cliente, "Numero_Envio", "")
+        BalanceAmount = Valor(Cliente, "Perfil_Plus", 0D)
     End Sub
 End Class
