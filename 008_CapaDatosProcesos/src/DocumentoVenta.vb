@@ -1760,6 +1760,95 @@ Partial Public Class DocumentoVenta
         Return Datos
     End Function
 
+#Region "Impresión"
+    ''' <summary>
+    ''' How much of the document is printed: its lines with their menus, fast food, supplements and
+    ''' packs (up to Copia), or the lines alone (from SinDetalle on).
+    ''' </summary>
+    Public Enum ModoImpresion As Integer
+        Completo = 0
+        Original = 1
+        Copia = 2
+        SinDetalle = 3
+        Resumen = 4
+    End Enum
+
+    ''' <summary>
+    ''' The lines to print: every line, or in Resumen only those with an amount.
+    ''' </summary>
+    Private Sub PrepararLineasImpresion(ByVal Destino As DsDocumentos.Documentos_LineasDataTable, ByVal Origen As DsDocumentos.Documentos_LineasDataTable,
+                                        ByVal Modo As ModoImpresion, ByVal Formato As String)
+        Destino.Merge(Origen)
+        If Modo = ModoImpresion.Resumen Then
+            For Each Linea As DsDocumentos.Documentos_LineasRow In Destino.Select("Total_Linea = 0")
+                Linea.Delete()
+            Next
+            Destino.AcceptChanges()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The print row of a document not in the database yet: its header fields, by name. False when
+    ''' the document has no header.
+    ''' </summary>
+    Private Function GenerarImpresionAux(ByVal Tabla As DsDocumentos.DocImpresionAuxDataTable) As Boolean
+        If Cab Is Nothing OrElse Cab.Rows.Count = 0 Then Return False
+        Dim Fila As DataRow = Tabla.NewRow()
+        For Each Columna As DataColumn In Tabla.Columns
+            If Cabecera.Table.Columns.Contains(Columna.ColumnName) AndAlso Not Cabecera.IsNull(Columna.ColumnName) AndAlso
+                    Cabecera.Table.Columns(Columna.ColumnName).DataType Is Columna.DataType Then
+                Fila(Columna) = Cabecera(Columna.ColumnName)
+            End If
+        Next
+        Tabla.Rows.Add(Fila)
+        Return True
+    End Function
+
+    ''' <summary>
+    ''' True when the print data has no line.
+    ''' </summary>
+    Private Shared Function EsDocumentoVacio(ByVal Datos As DsDocumentos) As Boolean
+        Return Datos.Documentos_Lineas.Rows.Count = 0
+    End Function
+
+    ''' <summary>
+    ''' The tip suggestions printed with the document: one row for it.
+    ''' </summary>
+    Private Sub CalcularPropinasImpresion(ByVal Tabla As DsDocumentos.DocImpresionAux_PropinasDataTable)
+        Tabla.AddDocImpresionAux_PropinasRow(Cabecera.Serie, Cabecera.Numero)
+    End Sub
+
+    ''' <summary>
+    ''' The printed lines (SubLineasVisuales) of the document's own lines; with detail, only the
+    ''' lines marked to print.
+    ''' </summary>
+    Private Sub CargarDetalleImpresion(ByVal Datos As DsDocumentos, ByVal Copias As Integer, ByVal ConDetalle As Boolean)
+        CopiarLineasVisuales(Datos.Documentos_Lineas, Datos.SubLineasVisuales)
+    End Sub
+
+    ''' <summary>
+    ''' The printed lines of a document of delivery notes: its delivery-note lines read from the
+    ''' database.
+    ''' </summary>
+    Private Sub CargarDetalleImpresionAlbaran(ByVal Datos As DsDocumentos, ByVal Copias As Integer, ByVal ConDetalle As Boolean)
+        CopiarLineasVisuales(Datos.SubLineasAlbaran, Datos.SubLineasVisuales)
+    End Sub
+
+    Private Shared Sub CopiarLineasVisuales(ByVal Origen As DataTable, ByVal Destino As DsDocumentos.SubLineasVisualesDataTable)
+        For Each Linea As DataRow In Origen.Select()
+            Dim Fila As DataRow = Destino.NewRow()
+            For Each Columna As DataColumn In Destino.Columns
+                If Origen.Columns.Contains(Columna.ColumnName) AndAlso Not Linea.IsNull(Columna.ColumnName) AndAlso
+                        Origen.Columns(Columna.ColumnName).DataType Is Columna.DataType Then
+                    Fila(Columna) = Linea(Columna.ColumnName)
+                End If
+            Next
+            Fila("Imprimir_Linea") = True
+            Destino.Rows.Add(Fila)
+        Next
+    End Sub
+#End Region
+
 #Region "Creación, cobros y numeración"
     ''' <summary>
     ''' Payments handed to an invoice of delivery notes (Entries, one per payment method used).

@@ -74,4 +74,22 @@ Public Class MenuLineEditor
         Private _nombre As String
     End Class
 
+    ''' <summary>
+    ''' A menu line repriced at another tariff: the shares its dishes take of the menu's price
+    ''' (Precio_Para_Desglose) are scaled so that they add up to the line's new price.
+    ''' </summary>
+    Public Shared Sub rba(ByVal Pedido As Order2, ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Tarifa As Integer)
+        If Pedido Is Nothing OrElse Linea Is Nothing Then Return
+        Dim Platos() As CapaDatos.DsComandas.Comandas_MenusRow = Pedido.mtj(Linea)
+        Dim Suma As Decimal = 0
+        For Each Plato As CapaDatos.DsComandas.Comandas_MenusRow In Platos
+            Suma += Plato.Precio_Para_Desglose
+        Next
+        If Suma = 0 OrElse Suma = Linea.Precio Then Return
+        Dim Factor As Decimal = Linea.Precio / Suma
+        For Each Plato As CapaDatos.DsComandas.Comandas_MenusRow In Platos
+            Plato.Precio_Para_Desglose = CapaUtil.zDecimales.FPrecio(Plato.Precio_Para_Desglose * Factor)
+        Next
+    End Sub
+
 End Class

@@ -9,6 +9,16 @@ Partial Public Class Order2
    ''' <summary>
    ''' Line table slots, in the order the constructor's flags link them.
    ''' </summary>
+   ''' <summary>
+   ''' Where a line's price comes from when the order is repriced: the general tariff, the
+   ''' article profile or the customer's tariff or agreed prices.
+   ''' </summary>
+   Private Enum PriceTier
+      General = 0
+      Perfil = 1
+      Cliente = 2
+   End Enum
+
    Public Enum Tabla
       Lineas = 1
       Comentarios = 2
@@ -3916,7 +3926,7 @@ Partial Public Class Order2
    ''' Tarifa nor as an article).
    ''' </summary>
    Public Function mnk(ByVal Articulo As Decimal, ByVal Unidades As Decimal, ByVal Tasas As PosTerminalConfig, ByVal Tarifa As Decimal, ByRef Mensaje As String) As Boolean
-      If Tasas.rho(Articulo, Tarifa) Is Nothing AndAlso Tasas.rhn(Articulo) Is Nothing Then
+      If Tasas.getRowArticuloPerfil(Articulo, Tarifa) Is Nothing AndAlso Tasas.ObtenerArticulo(Articulo) Is Nothing Then
          Mensaje = Articulo.ToString("0")
          Return False
       End If
@@ -3965,10 +3975,10 @@ Partial Public Class Order2
    Private Sub mnq(ByVal Linea As CapaDatos.DsComandas.Comandas_LineasRow, ByVal Contexto As ArticleLineContext, ByVal Documento As SalesDocumentBase,
                    ByVal Fecha As DateTime, ByVal Tasas As PosTerminalConfig, ByVal Tarifa As Decimal)
       If Not mnt(Linea, PriceTier.Cliente, Linea.Precio) Then Return
-      Contexto._profileArticle = Tasas.rho(Linea.PLU, Tarifa)
-      Contexto._article = Tasas.rhn(Linea.PLU)
+      Contexto._profileArticle = Tasas.getRowArticuloPerfil(Linea.PLU, Tarifa)
+      Contexto._article = Tasas.ObtenerArticulo(Linea.PLU)
       Contexto._temporaryPrice = Tasas.roi(Linea.PLU)
-      Contexto._tariff = ArticuloMantenimiento.yhr(Linea.PLU, Documento.PendingAmount)
+      Contexto._tariff = ArticuloMantenimiento.ObtenerTarifaFacturacion(Linea.PLU, Documento.PendingAmount)
       Contexto._agreedPrice = Documento.__ne29486ee54f2209a0bab6d82(Linea.PLU, Fecha)
       Contexto.qsb()
       Linea.Precio = Contexto._discountDetails.Precio

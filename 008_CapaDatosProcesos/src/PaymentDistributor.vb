@@ -172,7 +172,7 @@ Partial Public Class PaymentDistributor
         For Each Linea As PaymentLine In _lineas
             Dim Ranura As Integer = Array.IndexOf(Ranuras, Linea.Amount)
             If Ranura >= 0 Then
-                Dim Serie As String = Context._session.qga(Ranura + 1)
+                Dim Serie As String = Context._session.GetPaymentMethodSeries(Ranura + 1)
                 If Serie <> "" Then Return Serie
             End If
         Next

@@ -33,4 +33,21 @@ Public Class TreatmentCalculator
     ''' The line count is passed as Decimal, although it is kept internally as an Integer.
     ''' </summary>
     Public Delegate Sub TotalsHandler(Total As Decimal, NumLineas As Decimal)
+    ''' <summary>
+    ''' The unit price of a treatment line: the total of its sessions divided by the units of the
+    ''' line (the line's own price when it has no sessions).
+    ''' </summary>
+    Public Shared Function qpq(ByVal Pedido As Order2, ByVal Linea As DsComandas.Comandas_LineasRow, ByVal Tarifa As Integer) As Decimal
+        If Linea Is Nothing Then Return 0D
+        If Pedido Is Nothing OrElse Pedido.Lin(Order2.Tabla.Tratamientos) Is Nothing Then Return Linea.Precio
+        Dim Total As Decimal = 0
+        Dim Hay As Boolean = False
+        For Each Sesion As DsComandas.Comandas_TratamientosRow In Pedido.Lin(Order2.Tabla.Tratamientos).Select("Linea_Comanda = " & CapaUtil.zSQL.Numero(Linea.Linea))
+            Total += Sesion.Total_Linea
+            Hay = True
+        Next
+        If Not Hay OrElse Linea.Unidades = 0 Then Return Linea.Precio
+        Return CapaUtil.zDecimales.FPrecio(Total / Linea.Unidades)
+    End Function
+
 End Class
