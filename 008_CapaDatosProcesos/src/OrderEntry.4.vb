@@ -10,7 +10,7 @@ Partial Public Class OrderEntry
 
     Private PendingAmount As Decimal = 0
     Private IsBusy As Boolean = False
-    Private PriceSource As OrderStatusInfo = New OrderStatusInfo()
+    Private OfferManager As OrderStatusInfo = New OrderStatusInfo()
     Private HasSelectedLine As Boolean
     Public ArticleSelection As SalesDocumentBase = New AnonymousLoyaltyAccount()
     Private SelectedIndex As Integer = -1
@@ -238,6 +238,10 @@ Partial Public Class OrderEntry
     Public ReadOnly Property TotalAmount As Decimal
     Public ReadOnly Property PaidAmount As Decimal
     Public ReadOnly Property CurrentSession As PosTerminalConfig
+        Get
+            Return _configuration
+        End Get
+    End Property
 
     ''' <summary>
     ''' Builds a terminal session. Shared state (terminal number, session date, TerminalId,
@@ -750,7 +754,7 @@ Partial Public Class OrderEntry
                         ' three candidates must be compared on this same basis.
                         Dim nPrecioInicio As Decimal = CandidatoInicio2.Result.RoundedPrice1 * (1 - (CandidatoInicio2.Result.Price4 / 100))
                         Dim nPrecioInicioPedido As Decimal = CandidatoInicioPedido.Result.RoundedPrice1 * (1 - (CandidatoInicioPedido.Result.Price4 / 100))
-                        Dim nPrecioSincro As Decimal = CandidatoSincroFin._discountDetails.qsj * (1 - (CandidatoSincroFin._discountDetails.qsm / 100))
+                        Dim nPrecioSincro As Decimal = CandidatoSincroFin._discountDetails.Precio * (1 - (CandidatoSincroFin._discountDetails.Dto / 100))
 
                         Dim nPrecioMin As Decimal = zRutinas.Min(nPrecioInicio, nPrecioInicioPedido, nPrecioSincro)
                         ' On a tie the checks favour CandidatoInicio2, then CandidatoInicioPedido,
