@@ -78,10 +78,21 @@ Partial Public Class ArticlePriceCalculator
     Public LineNumber, ProfileCode As Integer
     Public TaxCode As Integer
 
+    ''' <summary>
+    ''' The order's own price type (the order header's Tipo_Precio_Comanda), 1 to 5; 0 leaves the
+    ''' salon's or the terminal's.
+    ''' </summary>
+    Public rqm As Integer
+
     Public Result As PriceResult
 
     Private mainSlot, auxSlot As PriceSlot
     Private hasAuxSlot As Boolean
+    ''' <summary>
+    ''' The sale's customer (Clientes) and its code, read again only when the code changes.
+    ''' </summary>
+    Private customerRow As CapaDatos.DsClientes.ClientesRow
+    Private customerCode As Decimal
 
 
     ''' <summary>
@@ -1284,5 +1295,335 @@ Partial Public Class ArticlePriceCalculator
         End Select
 
     End Function
+
+#Region "Etapas del calculo"
+
+    ''' <summary>
+    ''' True when there is an article to price. It also decides whether the item has an aux slot
+    ''' (a combined article or a second half with its article rows) and clears what the stages set
+    ''' on the slots in an earlier calculation.
+    ''' </summary>
+    Private Function bkeg() As Boolean
+        If ArticleRow Is Nothing AndAlso ProfileArticleRow Is Nothing Then Return False
+
+        hasAuxSlot = (IsCombinedPrice OrElse HasAuxiliaryArticle) AndAlso (AuxArticleRow IsNot Nothing OrElse AuxProfileArticleRow IsNot Nothing)
+        rrClear(mainSlot)
+        rrClear(auxSlot)
+        rebajasLevel = -1
+        Return True
+    End Function
+
+    Private Shared Sub rrClear(ByRef slot As PriceSlot)
+        slot.Tariff3Index = -1
+        slot.Tariff4Index = -1
+        slot.IsLocked = False
+        slot.ProfilePrice = 0
+        slot.FixedPrice = 0
+        slot.HasOverride = False
+        slot.HasFixedPrice = False
+        slot.SlotActive = False
+        slot.SlotTaxed = False
+        slot.SlotExempt = False
+    End Sub
+
+    ''' <summary>
+    ''' The base price type: the order's own (rqm), else the salon's for a salon order, else the
+    ''' terminal's; 1 when none is set. It prices the sale, the theoretical prices and the price
+    ''' without invitation.
+    ''' </summary>
+    Private Sub rrn(ByRef slot As PriceSlot)
+        Dim tipo As Integer = 0
+        If rqm >= 1 AndAlso rqm <= 5 Then
+            tipo = rqm
+        ElseIf RoomPriceTypeRow IsNot Nothing AndAlso Valor(RoomPriceTypeRow, "Tipo_Precio") > 0 Then
+            tipo = CInt(Valor(RoomPriceTypeRow, "Tipo_Precio"))
+        ElseIf TerminalPriceTypeRow IsNot Nothing Then
+            tipo = CInt(Valor(TerminalPriceTypeRow, "Tipo_Precio"))
+        End If
+        If tipo < 1 OrElse tipo > 5 Then tipo = 1
+
+        slot.Tariff1Index = tipo
+        slot.Tariff2Index = tipo
+        slot.Tariff3Index = tipo
+        slot.Tariff4Index = tipo
+    End Sub
+
+    ''' <summary>
+    ''' The customer's price type (Clientes.Tipo_Precio, 1 to 5) as the alternative to the price the
+    ''' other stages worked out; found tells whether the customer has one. The theoretical prices
+    ''' keep the base price type.
+    ''' </summary>
+    Private Sub rrn(ByRef slot As PriceSlot, ByRef found As Boolean)
+        found = False
+        Dim cliente As CapaDatos.DsClientes.ClientesRow = ClienteVenta()
+        If cliente Is Nothing Then Return
+        Dim tipo As Decimal = Valor(cliente, "Tipo_Precio")
+        If tipo < 1 OrElse tipo > 5 Then Return
+
+        slot.Tariff1Index = CInt(tipo)
+        slot.Tariff4Index = CInt(tipo)
+        found = True
+    End Sub
+
+    ''' <summary>
+    ''' The terminal's temporary price (Precios_Temporales) for the slot's sale price type: it
+    ''' applies when the row marks that price type (Precio1 to Precio5). found tells whether it does.
+    ''' </summary>
+    Private Sub rro(ByRef slot As PriceSlot, Optional ByRef found As Boolean = False)
+        found = False
+        If TemporaryPriceRow IsNot Nothing AndAlso slot.Tariff1Index >= 1 AndAlso slot.Tariff1Index <= 5 Then
+            found = Marca(TemporaryPriceRow, "Precio" & slot.Tariff1Index)
+        End If
+        slot.SlotTaxed = found
+    End Sub
+
+    ''' <summary>
+    ''' Happy hour: with the terminal's Activar_HoraFeliz and a price type line marked Hora_Feliz,
+    ''' the terminal's happy hour bands (Terminales_HoraFeliz: Tramo1..4 from Hora1 to Hora2, each
+    ''' with its price type) give the sale price type for the time the article is priced at.
+    ''' </summary>
+    Private Sub rrp(ByRef slot As PriceSlot)
+        If TerminalParametersRow Is Nothing OrElse Not Marca(TerminalParametersRow, "Activar_HoraFeliz") Then Return
+        Dim tipoPrecio As DataRow = If(RoomPriceTypeRow IsNot Nothing, CType(RoomPriceTypeRow, DataRow), TerminalPriceTypeRow)
+        If tipoPrecio Is Nothing OrElse Not Marca(tipoPrecio, "Hora_Feliz") Then Return
+
+        If happyHours Is Nothing Then
+            happyHours = New DataTable("Terminales_HoraFeliz")
+            Using ta As New CapaUtil.zTableAdapter
+                ta.FillConParametros(happyHours, "*", "Terminales_HoraFeliz", "Codigo = @Codigo",
+                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Codigo", Valor(TerminalParametersRow, "Codigo"))}, "Linea")
+            End Using
+        End If
+
+        Dim hora As TimeSpan = ValidTo.TimeOfDay
+        For Each banda As DataRow In happyHours.Rows
+            For n As Integer = 1 To 4
+                If banda.Table.Columns.Contains("Tramo" & n & "_Hora1") = False OrElse banda.IsNull("Tramo" & n & "_Hora1") OrElse banda.IsNull("Tramo" & n & "_Hora2") Then Continue For
+                Dim desde As TimeSpan = CDate(banda("Tramo" & n & "_Hora1")).TimeOfDay
+                Dim hasta As TimeSpan = CDate(banda("Tramo" & n & "_Hora2")).TimeOfDay
+                ' A band whose end is before its start runs past midnight.
+                Dim dentro As Boolean = If(desde <= hasta, hora >= desde AndAlso hora < hasta, hora >= desde OrElse hora < hasta)
+                Dim tipo As Decimal = Valor(banda, "Tipo_Precio" & n)
+                If dentro AndAlso tipo >= 1 AndAlso tipo <= 5 Then
+                    slot.Tariff1Index = CInt(tipo)
+                    slot.Tariff4Index = CInt(tipo)
+                    slot.IsChanged = True
+                    Exit Sub
+                End If
+            Next
+        Next
+    End Sub
+
+    Private happyHours As DataTable
+
+    ''' <summary>
+    ''' Home delivery and pick-up orders are sold at the terminal's home delivery price type
+    ''' (Tipo_Precio_SDO) when it has one.
+    ''' </summary>
+    Private Sub rrq(ByRef slot As PriceSlot)
+        If OrderType <> TiposComanda.Domicilio AndAlso OrderType <> TiposComanda.Recoger Then Return
+        Dim tipo As Decimal = Valor(TerminalParametersRow, "Tipo_Precio_SDO")
+        If tipo < 1 OrElse tipo > 5 Then Return
+        slot.Tariff1Index = CInt(tipo)
+        slot.Tariff4Index = CInt(tipo)
+    End Sub
+
+    ''' <summary>
+    ''' A consumption of an entry ticket (IsTakeAway) is sold at the line's consumption price type
+    ''' (ComboIndex, -1 when the line has none), else at the article's Tipo_Precio_Consumicion, which
+    ''' the line then keeps. Price type 0 makes it free.
+    ''' </summary>
+    Private Sub rrr(ByRef slot As PriceSlot)
+        If Not IsTakeAway Then Return
+        If ComboIndex < 0 OrElse ComboIndex > 5 Then
+            If ArticleRow Is Nothing OrElse ArticleRow.IsNull("Tipo_Precio_Consumicion") Then Return
+            ComboIndex = CInt(ArticleRow.Tipo_Precio_Consumicion)
+            If ComboIndex < 0 OrElse ComboIndex > 5 Then Return
+        End If
+        slot.Tariff1Index = ComboIndex
+    End Sub
+
+    ''' <summary>
+    ''' The special tariff (diets) the order is in gives its own price type (ProfileCode).
+    ''' </summary>
+    Private Sub rrs(ByRef slot As PriceSlot)
+        If ProfileCode < 1 OrElse ProfileCode > 5 Then Return
+        slot.Tariff1Index = ProfileCode
+        slot.Tariff4Index = ProfileCode
+    End Sub
+
+    ''' <summary>
+    ''' Staff consumption (IsPromotion) is sold at the terminal's staff price type
+    ''' (Tipo_Precio_Personal); 0 makes it free.
+    ''' </summary>
+    Private Sub rrt(ByRef slot As PriceSlot)
+        If Not IsPromotion Then Return
+        slot.Tariff1Index = PriceTypeOrZero(Valor(TerminalParametersRow, "Tipo_Precio_Personal"))
+    End Sub
+
+    ''' <summary>
+    ''' A gift (IsMixed) is sold at the terminal's gift price type (Tipo_Precio_Regalo); 0 makes it
+    ''' free.
+    ''' </summary>
+    Private Sub rru(ByRef slot As PriceSlot)
+        If Not IsMixed Then Return
+        slot.Tariff1Index = PriceTypeOrZero(Valor(TerminalParametersRow, "Tipo_Precio_Regalo"))
+    End Sub
+
+    ''' <summary>
+    ''' Sales (rebajas): with Activacion_RebajasTyC's level 2 to 4 in force on the date (no limit
+    ''' date, or not past it) and the article's season on sale (all seasons, or a line for its
+    ''' Temporada), sale price 1 to 3 (Precio_Rebajas_n with Dto_Rebajas_n) is the slot's price,
+    ''' also without invitation.
+    ''' </summary>
+    Private Sub rrv(ByRef slot As PriceSlot)
+        Dim nivel As Integer = NivelRebajas()
+        If nivel = 0 Then Return
+        Dim fila As DataRow = If(ProfileArticleRow IsNot Nothing, CType(ProfileArticleRow, DataRow), ArticleRow)
+        Dim precio As Decimal = Valor(fila, "Precio_Rebajas_" & nivel)
+        Dim dto As Decimal = Valor(fila, "Dto_Rebajas_" & nivel)
+        If precio = 0 AndAlso dto = 0 Then Return
+
+        If precio = 0 Then precio = GetTariffPrice(slot.Tariff1Index, Nothing, PriceMode.Standard, slot.SlotTaxed)
+        slot.HasOverride = True
+        slot.ProfilePrice = precio
+        slot.DiscountAmount = dto
+        slot.HasFixedPrice = True
+        slot.FixedPrice = precio
+        slot.SurchargeAmount = dto
+        slot.SlotExempt = True
+    End Sub
+
+    Private rebajasLevel As Integer = -1
+
+    ''' <summary>
+    ''' The sale price (1 to 3) in force for the article, 0 when none is.
+    ''' </summary>
+    Private Function NivelRebajas() As Integer
+        If rebajasLevel >= 0 Then Return rebajasLevel
+        rebajasLevel = 0
+        If ArticleRow Is Nothing Then Return 0
+
+        Dim activacion As New DataTable("Activacion_RebajasTyC")
+        Dim temporadas As New DataTable("Activacion_RebajasLineasTyC")
+        Using ta As New CapaUtil.zTableAdapter
+            ta.Fill(activacion, "*", "Activacion_RebajasTyC", "Codigo = 1")
+            If activacion.Rows.Count = 0 Then Return 0
+            Dim fila As DataRow = activacion.Rows(0)
+            Dim nivel As Decimal = Valor(fila, "Activar_Rebajas")
+            If nivel < 2 OrElse nivel > 4 Then Return 0
+            If Not fila.IsNull("Fecha_Limite_Rebajas") AndAlso CDate(fila("Fecha_Limite_Rebajas")) <> CapaUtil.zSQL.FechaMinima AndAlso ValidTo.Date > CDate(fila("Fecha_Limite_Rebajas")).Date Then Return 0
+            If Not Marca(fila, "Todas_Las_Temporadas") Then
+                Dim temporada As String = If(ArticleRow.IsNull("Temporada"), "", ArticleRow.Temporada)
+                ta.FillConParametros(temporadas, "Codigo_Temporada", "Activacion_RebajasLineasTyC", "Codigo = 1 AND Codigo_Temporada = @Temporada",
+                                     New List(Of SqlClient.SqlParameter) From {New SqlClient.SqlParameter("@Temporada", temporada)})
+                If temporadas.Rows.Count = 0 Then Return 0
+            End If
+            rebajasLevel = CInt(nivel - 1)
+        End Using
+        Return rebajasLevel
+    End Function
+
+    ''' <summary>
+    ''' The customer's discount (Clientes.Descuento) for the whole item, on the main slot only.
+    ''' </summary>
+    Private Sub rrw(ByRef slot As PriceSlot)
+        Dim cliente As CapaDatos.DsClientes.ClientesRow = ClienteVenta()
+        If cliente Is Nothing Then Return
+        Dim dto As Decimal = Valor(cliente, "Descuento")
+        If dto > 0 Then slot.DiscountAmount = dto
+    End Sub
+
+    ''' <summary>
+    ''' An invitation (IsEatIn) is free: the sale price type becomes 0 while the price without
+    ''' invitation keeps its own. An article that may not be sold as an invitation
+    ''' (NO_VenderComoInvitacion) clears the invitation and its reason.
+    ''' </summary>
+    Private Sub rrx(ByRef slot As PriceSlot)
+        If Not IsEatIn Then Return
+        Dim fila As DataRow = If(ProfileArticleRow IsNot Nothing, CType(ProfileArticleRow, DataRow), ArticleRow)
+        If Marca(fila, "NO_VenderComoInvitacion") Then
+            IsEatIn = False
+            ProfileName = ""
+            Return
+        End If
+        slot.Tariff1Index = 0
+        slot.HasOverride = False
+        slot.DiscountAmount = 0
+    End Sub
+
+    ''' <summary>
+    ''' The article's shop offer of price and discount (Tipo_Oferta_Activa 1, within its dates)
+    ''' sets the slot's price (Oferta1_Precio, when not 0) and discount (Oferta1_Dto). It is not
+    ''' given on free lines, on sale prices, or to a customer who takes no offers
+    ''' (Aplicar_Ofertas_En_TPV).
+    ''' </summary>
+    Private Sub rrz(ByRef slot As PriceSlot)
+        If slot.Tariff1Index = 0 OrElse slot.SlotExempt Then Return
+        Dim cliente As CapaDatos.DsClientes.ClientesRow = ClienteVenta()
+        If cliente IsNot Nothing AndAlso Not cliente.IsNull("Aplicar_Ofertas_En_TPV") AndAlso Not cliente.Aplicar_Ofertas_En_TPV Then Return
+
+        Dim oferta As OfertaTda
+        Dim hayOferta As Boolean
+        If ProfileArticleRow IsNot Nothing Then
+            hayOferta = PosTerminalConfig.riw(ProfileArticleRow, ValidTo, oferta)
+        Else
+            hayOferta = PosTerminalConfig.rix(ArticleRow, ValidTo, oferta)
+        End If
+        If Not hayOferta OrElse oferta.Tipo <> TiposOfertaTDA.PrecioDto Then Return
+
+        If oferta.PrecioDto.Precio <> 0 Then
+            slot.HasOverride = True
+            slot.ProfilePrice = oferta.PrecioDto.Precio
+        End If
+        If oferta.PrecioDto.Descuento <> 0 Then slot.DiscountAmount = oferta.PrecioDto.Descuento
+        slot.SlotActive = True
+    End Sub
+
+    ''' <summary>
+    ''' A manual price (IsHalfPrice, with BasePrice halved between the two slots of a combined
+    ''' item) replaces every other price, the one without invitation too, and locks the line's
+    ''' price; offers and sale prices no longer apply.
+    ''' </summary>
+    Private Sub rry(ByRef slot As PriceSlot)
+        If Not IsHalfPrice Then Return
+        slot.HasOverride = True
+        slot.ProfilePrice = BasePrice
+        slot.HasFixedPrice = True
+        slot.FixedPrice = BasePrice
+        slot.IsLocked = True
+        slot.SlotActive = False
+        slot.SlotExempt = False
+    End Sub
+
+    ''' <summary>
+    ''' The sale's customer: Context's customer code (BaseAmount) when the sale has one.
+    ''' </summary>
+    Private Function ClienteVenta() As CapaDatos.DsClientes.ClientesRow
+        Dim codigo As Decimal = 0
+        If Context IsNot Nothing AndAlso Context.IsEnabled Then codigo = Context.BaseAmount
+        If codigo <> customerCode Then
+            customerCode = codigo
+            customerRow = If(codigo = 0, Nothing, CustomerMaintenance.ObtenerCliente(codigo))
+        End If
+        Return customerRow
+    End Function
+
+    Private Shared Function PriceTypeOrZero(ByVal tipo As Decimal) As Integer
+        If tipo < 0 OrElse tipo > 5 Then Return 0
+        Return CInt(tipo)
+    End Function
+
+    Private Shared Function Valor(ByVal fila As DataRow, ByVal columna As String) As Decimal
+        If fila Is Nothing OrElse Not fila.Table.Columns.Contains(columna) OrElse fila.IsNull(columna) Then Return 0
+        Return CDec(fila(columna))
+    End Function
+
+    Private Shared Function Marca(ByVal fila As DataRow, ByVal columna As String) As Boolean
+        If fila Is Nothing OrElse Not fila.Table.Columns.Contains(columna) OrElse fila.IsNull(columna) Then Return False
+        Return CBool(fila(columna))
+    End Function
+
+#End Region
 
 End Class
