@@ -283,6 +283,10 @@ Public Class AppConfiguration
         Return False
     End Function
 
+    Public Shared Function EsAcuerdoRetail() As Boolean
+        Return False
+    End Function
+
     Public Shared Function EsGestion() As Boolean
         Return False
     End Function
@@ -312,6 +316,10 @@ Public Class AppConfiguration
     End Function
 
     Public Shared Function EsTipoMatriz() As Boolean
+        Return False
+    End Function
+
+    Public Shared Function EsTiendaJalterix() As Boolean
         Return False
     End Function
 

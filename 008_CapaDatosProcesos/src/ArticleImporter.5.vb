@@ -446,19 +446,19 @@ Partial Public Class ArticleImporter
 			' above.
 			cParamFidelizacionGenerales.Nuevo(drFATS.CampoCodigo(1, 0))
 
-			cParamFidelizacionGenerales.pTPV_Normal.Por_Cada_x_Euros = drFATS.CampoDecimal(82, 0)
-			cParamFidelizacionGenerales.pTPV_Normal.Regalar_x_Puntos = drFATS.CampoDecimal(83, 0)
-			cParamFidelizacionGenerales.pTPV_Normal.Puntos_Minimos = drFATS.CampoDecimal(104, 0)
-			cParamFidelizacionGenerales.pTPV_Normal.Puntos_Extras = drFATS.CampoDecimal(105, 0)
-			cParamFidelizacionGenerales.pTPV_Normal.Importe_Superior_a = drFATS.CampoDecimal(106, 0)
+			cParamFidelizacionGenerales.Fila.Por_Cada_x_Euros = drFATS.CampoDecimal(82, 0)
+			cParamFidelizacionGenerales.Fila.Regalar_x_Puntos = drFATS.CampoDecimal(83, 0)
+			cParamFidelizacionGenerales.Fila.Puntos_Minimos = drFATS.CampoDecimal(104, 0)
+			cParamFidelizacionGenerales.Fila.Puntos_Extras = drFATS.CampoDecimal(105, 0)
+			cParamFidelizacionGenerales.Fila.Importe_Superior_a = drFATS.CampoDecimal(106, 0)
 			' Settings with no source field start at zero or False.
-			cParamFidelizacionGenerales.pTPV_Normal.DarPuntos_CompraMinima = 0
-			cParamFidelizacionGenerales.pTPV_Normal.Cada_Centimo = 0
-			cParamFidelizacionGenerales.pTPV_Normal.Son_XX_Puntos = 0
-			cParamFidelizacionGenerales.pTPV_Normal.Emitir_Comprobante_Pago = False
+			cParamFidelizacionGenerales.Fila.DarPuntos_CompraMinima = 0
+			cParamFidelizacionGenerales.Fila.Cada_Centimo = 0
+			cParamFidelizacionGenerales.Fila.Son_XX_Puntos = 0
+			cParamFidelizacionGenerales.Fila.Emitir_Comprobante_Pago = False
 
 			While cParamFidelizacionGenerales.Grabar(False, True, True, True) = False
-				For Each drColumn As DataColumn In cParamFidelizacionGenerales.pTPV_Normal.GetColumnsInError
+				For Each drColumn As DataColumn In cParamFidelizacionGenerales.Fila.GetColumnsInError
 					Dim sColumna As String = drColumn.ColumnName
 					WriteLog("Parametros de Fidelización " & drFATS.CampoCodigo(1, 0) & " no generados", 2)
 					Exit While

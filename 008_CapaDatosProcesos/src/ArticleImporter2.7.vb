@@ -129,8 +129,8 @@ Partial Public Class ArticleImporter2
             Texto = Texto.TrimEnd(Chr(13), Chr(10))
             LineasArchivo = Split(Texto, vbCrLf)
 
-            'ValidateContent devuelve el error que dara en la importacion
-            tError = ValidateContent(Texto)
+            'ValidateHeader devuelve el error que dara en la importacion
+            tError = ValidateHeader(Texto)
             If tError <> "" Then
                 If qUIER Then
                     EventLogger.WriteRapportLine(String.Format(tError))
@@ -659,7 +659,7 @@ Partial Public Class ArticleImporter2
                                     ' Each active dimension needs a value list in columns 45 to
                                     ' 47, with values separated by backslashes, such as S\M\L. An
                                     ' empty column is refused, and a True result from
-                                    ' ResolveSeparator also refuses the line.
+                                    ' HayValoresRepetidos (an empty or repeated value) also refuses the line.
                                     If Datos(40) = "1" Or Datos(40) = "2" Or Datos(40) = "3" Then
                                         Datos1 = Split(Datos(45), "\")
                                         If Datos1.GetUpperBound(0) < 0 Or Datos(45) = "" Then
@@ -668,7 +668,7 @@ Partial Public Class ArticleImporter2
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
-                                        ElseIf ResolveSeparator(Datos(45), "\") Then
+                                        ElseIf HayValoresRepetidos(Datos(45), "\") Then
                                             If qUIER Then
                                                 EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14686), reg + 1, LineasArchivo(reg)))
                                             End If
@@ -685,7 +685,7 @@ Partial Public Class ArticleImporter2
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
-                                        ElseIf ResolveSeparator(Datos(46), "\") Then
+                                        ElseIf HayValoresRepetidos(Datos(46), "\") Then
                                             If qUIER Then
                                                 EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14688), reg + 1, LineasArchivo(reg)))
                                             End If
@@ -702,7 +702,7 @@ Partial Public Class ArticleImporter2
                                             End If
                                             ErrorEnCabeceraxx = True
                                             Continue For
-                                        ElseIf ResolveSeparator(Datos(47), "\") Then
+                                        ElseIf HayValoresRepetidos(Datos(47), "\") Then
                                             If qUIER Then
                                                 EventLogger.WriteRapportLine(String.Format(Traducs.Traducs.Traduc(14690), reg + 1, LineasArchivo(reg)))
                                             End If

@@ -84,7 +84,7 @@ Partial Public Class ArticleImporter2
             Exit Sub
         End If
 
-        mensaje = ValidateContent(p, l)
+        mensaje = ValidateLineFormat(p, l)
         If mensaje <> "" Then
             If d Then
                 EventLogger.WriteRapportLine(String.Format(mensaje))

@@ -33,6 +33,76 @@ Partial Public Class ArticleImporter2
     End Function
 
     ''' <summary>
+    ''' The short description an import gives an article built from its description: its first 10
+    ''' characters (the width of Descripcion_Abreviada).
+    ''' </summary>
+    Public Shared Sub CrearDescripcionAbreviada(ByVal pDescripcion As String, ByRef pAbreviada As String)
+        pAbreviada = Left(If(pDescripcion, "").Trim(), 10)
+    End Sub
+
+    ''' <summary>
+    ''' The three lines an article's key shows (Descripcion_Graf_Lin_1 to 3, 7 characters each)
+    ''' built from its description: whole words fill a line while they fit, a longer word is cut,
+    ''' and what does not fit in three lines is left out. "PATATAS FRITAS" gives "PATATAS",
+    ''' "FRITAS" and "".
+    ''' </summary>
+    Public Shared Sub CrearDescripcionesGraficas(ByVal pDescripcion As String, ByRef pLinea1 As String, ByRef pLinea2 As String, ByRef pLinea3 As String)
+        Const fAncho As Integer = 7
+        Dim fLineas() As String = {"", "", ""}
+        Dim fLinea As Integer = 0
+        For Each fPalabra As String In If(pDescripcion, "").Split({" "c}, StringSplitOptions.RemoveEmptyEntries)
+            If fPalabra.Length > fAncho Then fPalabra = fPalabra.Substring(0, fAncho)
+            If fLineas(fLinea) <> "" AndAlso fLineas(fLinea).Length + 1 + fPalabra.Length > fAncho Then fLinea += 1
+            If fLinea > 2 Then Exit For
+            fLineas(fLinea) = If(fLineas(fLinea) = "", fPalabra, fLineas(fLinea) & " " & fPalabra)
+        Next
+        pLinea1 = fLineas(0) : pLinea2 = fLineas(1) : pLinea3 = fLineas(2)
+    End Sub
+
+    ''' <summary>
+    ''' True when a list of values written with pSeparador between them (a dimension's sizes or
+    ''' colours, as S\M\L) has an empty value or the same value twice.
+    ''' </summary>
+    Public Shared Function HayValoresRepetidos(ByVal pValores As String, ByVal pSeparador As String) As Boolean
+        Dim fVistos As New HashSet(Of String)
+        For Each fValor As String In Split(If(pValores, ""), pSeparador)
+            If fValor.Trim() = "" OrElse Not fVistos.Add(fValor.Trim()) Then Return True
+        Next
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' The first check of a C/L/S import file (a C header line, the L lines that hang from it and
+    ''' the S line that saves it): "" when it holds lines and starts with a C header, else the
+    ''' report text.
+    ''' </summary>
+    Public Shared Function ValidateHeader(ByVal pTexto As String) As String
+        If If(pTexto, "").Trim() = "" Then Return "EL ARCHIVO ESTÁ VACÍO"
+        Dim fPrimera As String = Split(pTexto, vbCrLf)(0).Trim()
+        If Not fPrimera.StartsWith("C") Then Return String.Format("LA PRIMERA FILA DEL ARCHIVO DEBE SER UNA CABECERA (C) >>> {0}", fPrimera)
+        Return ""
+    End Function
+
+    ''' <summary>
+    ''' The format check of every line of a C/L/S import file: each non-blank line is split by
+    ''' pSeparador into more than one field and its first field is C, L or S. "" when all are, else
+    ''' the report text of the first that is not.
+    ''' </summary>
+    Public Shared Function ValidateLineFormat(ByVal pTexto As String, ByVal pSeparador As String) As String
+        If If(pSeparador, "") = "" Then Return "NO SE HA INDICADO EL SEPARADOR DE CAMPOS DEL ARCHIVO"
+        Dim fLineas() As String = Split(pTexto, vbCrLf)
+        For fFila As Integer = 0 To fLineas.GetUpperBound(0)
+            Dim fLinea As String = fLineas(fFila).Trim()
+            If fLinea = "" Then Continue For
+            Dim fCampos() As String = Split(fLinea, pSeparador)
+            If fCampos.Length < 2 OrElse (fCampos(0) <> "C" AndAlso fCampos(0) <> "L" AndAlso fCampos(0) <> "S") Then
+                Return String.Format("LA FILA {0} DEL ARCHIVO NO TIENE EL FORMATO ESPERADO (C, L O S Y CAMPOS SEPARADOS POR '{1}') >>> {2}", fFila + 1, pSeparador, fLinea)
+            End If
+        Next
+        Return ""
+    End Function
+
+    ''' <summary>
     ''' Imports every line of the articles file named in importRow. TipoArticulos = 1 selects the
     ''' short layout of at least 7 fields; any other value selects the full layout of at least 37
     ''' fields. On each line all field checks run before anything is created, so a malformed line
@@ -378,11 +448,11 @@ Partial Public Class ArticleImporter2
                                 If crearDescrAbrev Then
                                     ' descrAbrev and the graphic lines are declared outside the
                                     ' loop and keep their values from earlier lines.
-                                    ResolveSeparator(campos(1), descrAbrev)
+                                    CrearDescripcionAbreviada(campos(1), descrAbrev)
                                     articulo.Article.Descripcion_Abreviada = descrAbrev
                                 End If
                                 If crearDescrGraf Then
-                                    ResolveSeparator(campos(1), descrGraf1, descrGraf2, descrGraf3)
+                                    CrearDescripcionesGraficas(campos(1), descrGraf1, descrGraf2, descrGraf3)
                                     articulo.Article.Descripcion_Graf_Lin_1 = descrGraf1
                                     articulo.Article.Descripcion_Graf_Lin_2 = descrGraf2
                                     articulo.Article.Descripcion_Graf_Lin_3 = descrGraf3
@@ -441,11 +511,11 @@ Partial Public Class ArticleImporter2
                                 articulo.Article.Descripcion_Cocina = campos(1)
 
                                 If crearDescrAbrev Then
-                                    ResolveSeparator(campos(1), descrAbrev)
+                                    CrearDescripcionAbreviada(campos(1), descrAbrev)
                                     articulo.Article.Descripcion_Abreviada = descrAbrev
                                 End If
                                 If crearDescrGraf Then
-                                    ResolveSeparator(campos(1), descrGraf1, descrGraf2, descrGraf3)
+                                    CrearDescripcionesGraficas(campos(1), descrGraf1, descrGraf2, descrGraf3)
                                     articulo.Article.Descripcion_Graf_Lin_1 = descrGraf1
                                     articulo.Article.Descripcion_Graf_Lin_2 = descrGraf2
                                     articulo.Article.Descripcion_Graf_Lin_3 = descrGraf3
@@ -1091,11 +1161,11 @@ Partial Public Class ArticleImporter2
                                 ' fields 18 and 21 to 23 with values built from the main
                                 ' description.
                                 If crearDescrAbrev Then
-                                    ResolveSeparator(campos(1), descrAbrev)
+                                    CrearDescripcionAbreviada(campos(1), descrAbrev)
                                     articulo.Article.Descripcion_Abreviada = descrAbrev
                                 End If
                                 If crearDescrGraf Then
-                                    ResolveSeparator(campos(1), descrGraf1, descrGraf2, descrGraf3)
+                                    CrearDescripcionesGraficas(campos(1), descrGraf1, descrGraf2, descrGraf3)
                                     articulo.Article.Descripcion_Graf_Lin_1 = descrGraf1
                                     articulo.Article.Descripcion_Graf_Lin_2 = descrGraf2
                                     articulo.Article.Descripcion_Graf_Lin_3 = descrGraf3
@@ -1221,11 +1291,11 @@ Partial Public Class ArticleImporter2
                                 articulo.Article.Libre3 = False
 
                                 If crearDescrAbrev Then
-                                    ResolveSeparator(campos(1), descrAbrev)
+                                    CrearDescripcionAbreviada(campos(1), descrAbrev)
                                     articulo.Article.Descripcion_Abreviada = descrAbrev
                                 End If
                                 If crearDescrGraf Then
-                                    ResolveSeparator(campos(1), descrGraf1, descrGraf2, descrGraf3)
+                                    CrearDescripcionesGraficas(campos(1), descrGraf1, descrGraf2, descrGraf3)
                                     articulo.Article.Descripcion_Graf_Lin_1 = descrGraf1
                                     articulo.Article.Descripcion_Graf_Lin_2 = descrGraf2
                                     articulo.Article.Descripcion_Graf_Lin_3 = descrGraf3

@@ -130,7 +130,7 @@ Partial Public Class ArticleImporter
             Dim Marca As New BrandNameLookup
             Dim TipoArticulo As New ArticleTypeLookup
             Marca.Nuevo(1)
-            Marca.Mi.Descripcion = "Genérica"
+            Marca.Marca.Descripcion = "Genérica"
             If Not Marca.Grabar(False, True, True, True) Then
                 CodMarcaGral = 0
             Else
@@ -138,7 +138,7 @@ Partial Public Class ArticleImporter
             End If
 
             TipoArticulo.Nuevo(1)
-            TipoArticulo.Mi.Descripcion = "Genérico"
+            TipoArticulo.TipoArticulo.Descripcion = "Genérico"
             If Not TipoArticulo.Grabar(False, True, True, True) Then
                 CodTipoGral = 0
             Else

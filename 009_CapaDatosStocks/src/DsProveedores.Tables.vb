@@ -430,6 +430,10 @@ Partial Public Class DsProveedores
             Me.columnCodigo.AllowDBNull = false
         End Sub
 
+        Public Function FindByCodigo(ByVal Codigo As Decimal) As ProveedoresRow
+            Return CType(Me.Rows.Find(New Object() {Codigo}),ProveedoresRow)
+        End Function
+
         Public Function NewProveedoresRow() As ProveedoresRow
             Return CType(Me.NewRow,ProveedoresRow)
         End Function
