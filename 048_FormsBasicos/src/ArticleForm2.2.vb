@@ -198,7 +198,7 @@ Partial Public Class ArticleForm2
         ' shared by three of the points columns.
         mNoMuestraMonedaRestriccion.MostrarMoneda = False
         'Fidelizacion
-        If ClientSettingsHost.GeneralSettings.Activar_Fidelizacion Then
+        If AppState.GeneralParams.Activar_Fidelizacion Then
             _focusController.AddGridR(ResultsGrid, "Puntos_Extra", zModTipos.TipoRes.Ninguna, Nothing, mNoMuestraMonedaRestriccion)
             _focusController.AddGridR(ResultsGrid, "Puntos_Por_Cada_X_Importe", zModTipos.TipoRes.Precio, Nothing, Nothing)
             _focusController.AddGridR(ResultsGrid, "Puntos_Regalar_Y_Puntos", zModTipos.TipoRes.Ninguna, Nothing, mNoMuestraMonedaRestriccion)

@@ -129,7 +129,7 @@ Partial Class ArticleForm3
         ' A translation without {0} shows no tax name. One with stray braces or a higher index
         ' makes String.Format throw FormatException, and the captions after this line are then
         ' never set.
-        Me.aabj.Text = String.Format(Traducs.Traducs.Traduc(2714), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        Me.aabj.Text = String.Format(Traducs.Traducs.Traduc(2714), AppState.GeneralParams.Nombre_Impuesto_Corto)
         Me.aabi.Text = Traducs.Traducs.Traduc(2715)
 
 
@@ -140,9 +140,9 @@ Partial Class ArticleForm3
         Me.Codigo_Depto_Asoc_CombinadoLabel.Text = Traducs.Traducs.Traduc(2717)
         ' Text 2718 follows the same format rule, with the tax name as {0}. Three labels use it,
         ' so if the argument changes, keep all three in step.
-        Me.aafu.Text = String.Format(Traducs.Traducs.Traduc(2718), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Me.aakf.Text = String.Format(Traducs.Traducs.Traduc(2718), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Me.Label20.Text = String.Format(Traducs.Traducs.Traduc(2718), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        Me.aafu.Text = String.Format(Traducs.Traducs.Traduc(2718), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Me.aakf.Text = String.Format(Traducs.Traducs.Traduc(2718), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Me.Label20.Text = String.Format(Traducs.Traducs.Traduc(2718), AppState.GeneralParams.Nombre_Impuesto_Corto)
         Me.aabw.Text = Traducs.Traducs.Traduc(2719)
 
 
@@ -621,7 +621,7 @@ Partial Class ArticleForm3
 
         Me.LblDescripcion.Text = Traducs.Traducs.Traduc(13630)
         ' Text 13635 also takes the short tax name as {0}.
-        Me.Label46.Text = String.Format(Traducs.Traducs.Traduc(13635), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        Me.Label46.Text = String.Format(Traducs.Traducs.Traduc(13635), AppState.GeneralParams.Nombre_Impuesto_Corto)
 
         Me.aamo.Text = Traducs.Traducs.Traduc(13643)
         Me.aami.Text = Traducs.Traducs.Traduc(13631)
@@ -631,11 +631,11 @@ Partial Class ArticleForm3
 
         ' Five labels share text 9931, each formatted with the short tax name. A bad placeholder
         ' in that text throws at the first of them, so none of the five is set.
-        Me.aamz.Text = String.Format(Traducs.Traducs.Traduc(9931), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Me.aand.Text = String.Format(Traducs.Traducs.Traduc(9931), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Me.aanc.Text = String.Format(Traducs.Traducs.Traduc(9931), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Me.aanb.Text = String.Format(Traducs.Traducs.Traduc(9931), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Me.aana.Text = String.Format(Traducs.Traducs.Traduc(9931), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        Me.aamz.Text = String.Format(Traducs.Traducs.Traduc(9931), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Me.aand.Text = String.Format(Traducs.Traducs.Traduc(9931), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Me.aanc.Text = String.Format(Traducs.Traducs.Traduc(9931), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Me.aanb.Text = String.Format(Traducs.Traducs.Traduc(9931), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Me.aana.Text = String.Format(Traducs.Traducs.Traduc(9931), AppState.GeneralParams.Nombre_Impuesto_Corto)
         'PROVEEDOR (ETIQUETAS)
         Me.aamv.Text = Traducs.Traducs.Traduc(3723) + " 1"
         Me.aamt.Text = Traducs.Traducs.Traduc(3723) + " 2"

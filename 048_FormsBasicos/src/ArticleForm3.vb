@@ -512,8 +512,8 @@ Partial Public Class ArticleForm3
                 ' The translated text is used as a composite format string and receives the short
                 ' tax name as {0}. A text without a placeholder drops the name, and a stray brace
                 ' in the translation makes String.Format throw FormatException.
-                .Columns("Precio_Sin_IVA").Header.Caption = String.Format(Traducs.Traducs.Traduc(2574), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-                .Columns("Precio_Con_IVA").Header.Caption = String.Format(Traducs.Traducs.Traduc(2573), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+                .Columns("Precio_Sin_IVA").Header.Caption = String.Format(Traducs.Traducs.Traduc(2574), AppState.GeneralParams.Nombre_Impuesto_Corto)
+                .Columns("Precio_Con_IVA").Header.Caption = String.Format(Traducs.Traducs.Traduc(2573), AppState.GeneralParams.Nombre_Impuesto_Corto)
                 .Columns("Dto1").Header.Caption = Traducs.Traducs.Traduc(3317)
                 .Columns("Dto2").Header.Caption = Traducs.Traducs.Traduc(3318)
                 ' The commission number is appended with no space, so the caption ends in "…1".

@@ -42,8 +42,8 @@ Public Class ArticleMassEntryForm
             .Columns("Dto3").Header.Caption = String.Format(Traduc(22879), "3")
             .Columns("Dto4").Header.Caption = String.Format(Traduc(22879), "4")
             .Columns("Dto5").Header.Caption = String.Format(Traduc(22879), "5")
-            .Columns("Codigo_Iva").Header.Caption = ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto
-            .Columns("Porcen_Iva").Header.Caption = "%" + ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto
+            .Columns("Codigo_Iva").Header.Caption = AppState.GeneralParams.Nombre_Impuesto_Corto
+            .Columns("Porcen_Iva").Header.Caption = "%" + AppState.GeneralParams.Nombre_Impuesto_Corto
             .Columns("Desc_Graf_Lin1").Header.Caption = Traduc(15478) + " 1"
             .Columns("Desc_Graf_Lin2").Header.Caption = Traduc(15478) + " 2"
             .Columns("Desc_Graf_Lin3").Header.Caption = Traduc(15478) + " 3"
@@ -153,13 +153,13 @@ Public Class ArticleMassEntryForm
     ''' department, and reloads the screen.
     ''' </summary>
     Private Sub Grabar()
-        Dim Art As ArticleItem = New ArticleItem(False, False, False, False, False, False, False, False, False, False, False)
+        Dim Art As ArticuloMantenimiento = New ArticuloMantenimiento(False, False, False, False, False, False, False, False, False, False, False)
         Dim row As DsEntradaMasivaArticulos.ArticulosRow
         Dim hayalguno As Integer = 0
         Dim i As Integer
         Dim cTableAdapter As CapaUtil.zTableAdapter = New CapaUtil.zTableAdapter
         Dim cTablePerfil As CapaUtil.zTableAdapter = New CapaUtil.zTableAdapter
-        Dim PerfilesArticulos As ProfileArticleMaintenance
+        Dim PerfilesArticulos As ProfileLineValidator
         Dim DepartamentosPerfil As CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesRow = Nothing
         Dim DepartamentosAsociadosPerfil As CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesRow = Nothing
         Dim rowperfileterminal As DataRow()
@@ -190,7 +190,7 @@ Public Class ArticleMassEntryForm
             End Using
         End If
 
-        PerfilesArticulos = New ProfileArticleMaintenance(True)
+        PerfilesArticulos = New ProfileLineValidator(True)
 
         Dim DepartamentosPerfiles As CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesDataTable = New CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesDataTable
         Dim DepartamentosAsociadosPerfiles As CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable = New CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable
@@ -268,7 +268,7 @@ Public Class ArticleMassEntryForm
                 Art.Tabla.Es_PlatoDeMenu = MenuDishCheck.Checked
                 Art.Tabla.Precio_Modificable = PriceEditableCheck.Checked
                 Art.Tabla.NO_VenderComoInvitacion = NoInvitationSaleCheck.Checked
-                If ClientSettingsHost.GeneralSettings.EnPlus_HeredarColorDepar = True Then
+                If AppState.GeneralParams.EnPlus_HeredarColorDepar = True Then
                     ' Department 0 is skipped; a department that cannot be read leaves the colours
                     ' unchanged.
                     If Art.Tabla.Cod_Depto_Venta > 0 Then

@@ -146,7 +146,7 @@ Partial Public Class ArticleOfferEditForm
         Dim otAPE_P As CapaDatos.DsPerfilesArticulos.Articulos_PerfilDataTable = New CapaDatos.DsPerfilesArticulos.Articulos_PerfilDataTable
         Dim drAPE_P As CapaDatos.DsPerfilesArticulos.Articulos_PerfilRow
 
-        Dim rAPEP As ProfileArticleMaintenance
+        Dim rAPEP As ProfileLineValidator
         Dim otDP_P As CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesDataTable
         Dim drDP_P As CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesRow
         Dim otDAP_P As CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable
@@ -167,10 +167,10 @@ Partial Public Class ArticleOfferEditForm
             Using oBotones As New ActionButtonsForm
                 ' After the dialog, 1 leaves, 2 lets the user pick profiles and 3 copies to every
                 ' listed profile. Any other value, including the initial 0, copies nothing.
-                oBotones.SelectOption(nMarcar, False, True, False, True, False)
+                oBotones.SeleccionarAsignacionPerfil(nMarcar, False, True, False, True, False)
             End Using
             If nMarcar = 1 Then Exit Sub
-            rAPEP = New ProfileArticleMaintenance(True)
+            rAPEP = New ProfileLineValidator(True)
 
             If nMarcar = 2 Then
                 Using oCapaDatos As ProfileSelectionForm = New ProfileSelectionForm
@@ -191,7 +191,7 @@ Partial Public Class ArticleOfferEditForm
                     Next
 
                     oCapaPerfiles.Fill(dt, "*", "Perfiles_Terminal", Filtro, "", False, True, "")
-                    listPerfiles = oCapaDatos.SelectProfiles(Traduc(5331), dt)
+                    listPerfiles = oCapaDatos.CuadroSeleccionPerfil(Traduc(5331), dt)
 
                     ' A Nothing selection leaves without copying anything.
                     If listPerfiles Is Nothing Then Exit Sub
@@ -200,7 +200,7 @@ Partial Public Class ArticleOfferEditForm
                         ' A profile that Leer cannot read is skipped; the loop carries on with the
                         ' rest.
                         If rAPEP.Leer(listPerfiles(i).ToString) Then
-                            rAPEP.CopyFromArticle(Articulo.Current)
+                            rAPEP.CopiarDatosArticulo(Articulo.Current)
                             rAPEP.Grabar(False, True, True, True)
                         End If
                     Next
@@ -209,7 +209,7 @@ Partial Public Class ArticleOfferEditForm
             ElseIf nMarcar = 3 Then
                 For Each drAPE_P In otAPE_P.Select
                     If rAPEP.Leer(drAPE_P.Perfil) Then
-                        rAPEP.CopyFromArticle(Articulo.Current)
+                        rAPEP.CopiarDatosArticulo(Articulo.Current)
                         rAPEP.Grabar(False, True, True, True)
                     End If
                 Next
@@ -219,10 +219,10 @@ Partial Public Class ArticleOfferEditForm
             'En Departamentos_Perfiles , DepartamentosAsociados_Perfiles
 
             Using oBotones As New ActionButtonsForm
-                oBotones.SelectOption(nMarcar, False, True, True, False, False)
+                oBotones.SeleccionarAsignacionPerfil(nMarcar, False, True, True, False, False)
             End Using
             If nMarcar = 1 Then Exit Sub
-            rAPEP = New ProfileArticleMaintenance(True)
+            rAPEP = New ProfileLineValidator(True)
 
             otDP_P = New CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesDataTable
             otDAP_P = New CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable
@@ -254,7 +254,7 @@ Partial Public Class ArticleOfferEditForm
                     Next
 
                     oCapaPerfiles.Fill(dt, "*", "Perfiles_Terminal", Filtro, "", False, True, "")
-                    listPerfiles = oCapaDatos.SelectProfiles(Traduc(5331), dt)
+                    listPerfiles = oCapaDatos.CuadroSeleccionPerfil(Traduc(5331), dt)
 
                     If listPerfiles Is Nothing Then Exit Sub
 
@@ -263,15 +263,15 @@ Partial Public Class ArticleOfferEditForm
                         ' profile listed in both tables is therefore copied and saved twice.
                         For Each drDP_P In otDP_P.Select("Perfil = " & listPerfiles(i).ToString)
                             If rAPEP.Leer(listPerfiles(i).ToString) Then
-                                ' The department branch passes True as the second CopyFromArticle
+                                ' The department branch passes True as the second CopiarDatosArticulo
                                 ' argument; the Articulos_Perfil branch does not.
-                                rAPEP.CopyFromArticle(Articulo.Current, True)
+                                rAPEP.CopiarDatosArticulo(Articulo.Current, True)
                                 rAPEP.Grabar(False, True, True, True)
                             End If
                         Next
                         For Each drDAP_P In otDAP_P.Select("Perfil = " & listPerfiles(i).ToString)
                             If rAPEP.Leer(listPerfiles(i).ToString) Then
-                                rAPEP.CopyFromArticle(Articulo.Current, True)
+                                rAPEP.CopiarDatosArticulo(Articulo.Current, True)
                                 rAPEP.Grabar(False, True, True, True)
                             End If
                         Next
@@ -283,13 +283,13 @@ Partial Public Class ArticleOfferEditForm
                 ' twice.
                 For Each drDP_P In otDP_P.Select
                     If rAPEP.Leer(drDP_P.Perfil) Then
-                        rAPEP.CopyFromArticle(Articulo.Current, True)
+                        rAPEP.CopiarDatosArticulo(Articulo.Current, True)
                         rAPEP.Grabar(False, True, True, True)
                     End If
                 Next
                 For Each drDAP_P In otDAP_P.Select
                     If rAPEP.Leer(drDAP_P.Perfil) Then
-                        rAPEP.CopyFromArticle(Articulo.Current, True)
+                        rAPEP.CopiarDatosArticulo(Articulo.Current, True)
                         rAPEP.Grabar(False, True, True, True)
                     End If
                 Next

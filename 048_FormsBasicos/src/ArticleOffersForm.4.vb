@@ -50,9 +50,9 @@ Partial Public Class ArticleOffersForm
         ' tax name. A slot numbered {1} or higher makes String.Format throw, because only one
         ' argument is passed. For example, "Cód. {0}" with the short name "IVA" shows "Cód. IVA".
         ' A Nothing short name is inserted as empty text.
-        Label15.Text = String.Format(Traduc(2718), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Label19.Text = String.Format(Traduc(2718), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        LblCod_Iva_Venta.Text = String.Format(Traduc(2718), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        Label15.Text = String.Format(Traduc(2718), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Label19.Text = String.Format(Traduc(2718), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        LblCod_Iva_Venta.Text = String.Format(Traduc(2718), AppState.GeneralParams.Nombre_Impuesto_Corto)
         LabelPriceCombined.Text = Traduc(2719)
         LblCod_Perfil_Comentario.Text = Traduc(2720) 'Serie
         LblColor_Fondo.Text = Traduc(838) 'Color de fondo en: 

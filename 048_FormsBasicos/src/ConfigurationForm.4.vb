@@ -292,7 +292,7 @@ Protected Overrides Sub TraducirFormulario()
   ' fails. If the text has any other unmatched brace, String.Format throws a FormatException. That
   ' exception ends this method, so every caption after this line keeps its designer text. A null
   ' tax name is formatted as an empty string.
-  Label1.Text = String.Format(Traducs.Traducs.Traduc(1219), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)  ' "Plus Prepago por % de Impuesto"
+  Label1.Text = String.Format(Traducs.Traducs.Traduc(1219), AppState.GeneralParams.Nombre_Impuesto_Corto)  ' "Plus Prepago por % de Impuesto"
   CheckSetting7.Text = Traducs.Traducs.Traduc(1220)  ' "Plus por prepago: Incluido o no en pago SDO"
   InfoLabel6.Text = Traducs.Traducs.Traduc(1223)  ' "Detallar Alfabeticamente/Cronológicamente"
   Facturas_Rectificativas.Text = Traducs.Traducs.Traduc(1225)
@@ -322,8 +322,8 @@ Protected Overrides Sub TraducirFormulario()
   Invitaciones_Mesas.Text = Traducs.Traducs.Traduc(1246)
   ' Label2 and Label3 both format catalogue text 1247 with the short tax name, so they always show
   ' the same caption. A brace error in that one entry breaks both lines and everything after them.
-  Label2.Text = String.Format(Traducs.Traducs.Traduc(1247), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-  Label3.Text = String.Format(Traducs.Traducs.Traduc(1247), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+  Label2.Text = String.Format(Traducs.Traducs.Traduc(1247), AppState.GeneralParams.Nombre_Impuesto_Corto)
+  Label3.Text = String.Format(Traducs.Traducs.Traduc(1247), AppState.GeneralParams.Nombre_Impuesto_Corto)
   Margenes.Text = Traducs.Traducs.Traduc(1248)
   CheckSetting13.Text = Traducs.Traducs.Traduc(1248)
   CheckSetting19.Text = Traducs.Traducs.Traduc(1248)
@@ -390,10 +390,10 @@ Protected Overrides Sub TraducirFormulario()
   ' Four controls format catalogue text 1288 with the short tax name, under the same placeholder
   ' rules as Label1. The tax name is read each time this method runs. A change to the tax name
   ' after the form opens only shows up once the captions are set again.
-  Resumen_Iva.Text = String.Format(Traducs.Traducs.Traduc(1288), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-  OptionCheck20.Text = String.Format(Traducs.Traducs.Traduc(1288), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-  OptionCheck56.Text = String.Format(Traducs.Traducs.Traduc(1288), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-  ExtraFlag05.Text = String.Format(Traducs.Traducs.Traduc(1288), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+  Resumen_Iva.Text = String.Format(Traducs.Traducs.Traduc(1288), AppState.GeneralParams.Nombre_Impuesto_Corto)
+  OptionCheck20.Text = String.Format(Traducs.Traducs.Traduc(1288), AppState.GeneralParams.Nombre_Impuesto_Corto)
+  OptionCheck56.Text = String.Format(Traducs.Traducs.Traduc(1288), AppState.GeneralParams.Nombre_Impuesto_Corto)
+  ExtraFlag05.Text = String.Format(Traducs.Traducs.Traduc(1288), AppState.GeneralParams.Nombre_Impuesto_Corto)
   Seguimiento_Articulo.Text = Traducs.Traducs.Traduc(1289)
   CheckSetting23.Text = Traducs.Traducs.Traduc(1289) 'Seguimiento de un Articulo
   CheckSetting25.Text = Traducs.Traducs.Traduc(1289) 'Seguimiento de un Articulo

@@ -215,11 +215,11 @@ Public Class MassColumnsEditForm
                 ' decimal setting. With 3 decimals the mask becomes "{LOC}{double:-9.3} $", which
                 ' allows negatives and up to 9 integer digits.
                 DecimalEditor.MaskInput = "{LOC}{double:-9." &
-                    ClientSettingsHost.GeneralSettings.Num_Decimales_Unidades_Venta & "} $"
+                    AppState.GeneralParams.Num_Decimales_Unidades_Venta & "} $"
 
             Else
                 DecimalEditor.MaskInput = "{LOC}{double:-9." &
-                    ClientSettingsHost.GeneralSettings.Num_Decimales_Precio_Venta & "} $"
+                    AppState.GeneralParams.Num_Decimales_Precio_Venta & "} $"
             End If
 
 

@@ -196,7 +196,7 @@ Public Class MassProfileEditForm
 
         restriction.MostrarMoneda = False
 
-        If ClientSettingsHost.GeneralSettings.Activar_Fidelizacion Then
+        If AppState.GeneralParams.Activar_Fidelizacion Then
 
             focusControl.AddGridR(Me.ArticleGrid, "Puntos_Extras", TipoRes.Ninguna, Nothing, restriction)
             focusControl.AddGridR(Me.ArticleGrid, "Puntos_Por_Cada_X_Importe", TipoRes.Precio, Nothing, Nothing)

@@ -310,8 +310,8 @@ Partial Class PosSettingsForm
         ' 22193 may use only index {0}. A {1} or a stray brace throws FormatException, and the
         ' captions after this line are then never set. A null tax name is written as an empty
         ' string.
-        Label33.Text = String.Format(Traduc(22194), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Label20.Text = String.Format(Traduc(22193), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        Label33.Text = String.Format(Traduc(22194), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Label20.Text = String.Format(Traduc(22193), AppState.GeneralParams.Nombre_Impuesto_Corto)
 
         Trabajar_ConTodosLosSalones.Text = Traduc(17591)
         ' Same pattern as above: text 17592 followed by a number from 1 to 5.
@@ -351,8 +351,8 @@ Partial Class PosSettingsForm
 
         ' Same rule as the tax captions above: texts 22195 and 22196 take the short tax name at
         ' {0} and may hold no other format item.
-        InfoLabel6.Text = String.Format(Traduc(22195), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Label34.Text = String.Format(Traduc(22196), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        InfoLabel6.Text = String.Format(Traduc(22195), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Label34.Text = String.Format(Traduc(22196), AppState.GeneralParams.Nombre_Impuesto_Corto)
 
         MonitorDeEntrega_Activo.Text = Traduc(22197)
         Label41.Text = Traduc(22198)

@@ -343,8 +343,8 @@ Partial Class TerminalSettingsForm2
         ' For example, a text "Price with {0}" and a short name "VAT" give "Price with VAT". Text
         ' without {0} simply omits the name. A placeholder above {0} makes String.Format throw a
         ' FormatException, and a null short name is shown as empty.
-        Label27.Text = String.Format(Traducs.Traducs.Traduc(22193), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        SecondLabel.Text = String.Format(Traducs.Traducs.Traduc(22194), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        Label27.Text = String.Format(Traducs.Traducs.Traduc(22193), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        SecondLabel.Text = String.Format(Traducs.Traducs.Traduc(22194), AppState.GeneralParams.Nombre_Impuesto_Corto)
 
         Trabajar_ConTodosLosSalones.Text = Traducs.Traducs.Traduc(17591)
         ' The digits follow the order of this list, not the control names, so the label named as
@@ -368,8 +368,8 @@ Partial Class TerminalSettingsForm2
         Label32.Text = Traducs.Traducs.Traduc(22041)
         ' Same format rule as the other tax captions: the catalogue text may use only {0}, which
         ' receives the short tax name.
-        ThirdLabel.Text = String.Format(Traducs.Traducs.Traduc(22195), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
-        Label41.Text = String.Format(Traducs.Traducs.Traduc(22196), ClientSettingsHost.GeneralSettings.Nombre_Impuesto_Corto)
+        ThirdLabel.Text = String.Format(Traducs.Traducs.Traduc(22195), AppState.GeneralParams.Nombre_Impuesto_Corto)
+        Label41.Text = String.Format(Traducs.Traducs.Traduc(22196), AppState.GeneralParams.Nombre_Impuesto_Corto)
 
         MonitorDeEntrega_Activo.Text = Traducs.Traducs.Traduc(22197)
         Label43.Text = Traducs.Traducs.Traduc(22198)

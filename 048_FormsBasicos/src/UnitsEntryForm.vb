@@ -31,7 +31,7 @@ Public Class UnitsEntryForm
     ''' Sets up the grid for an article of one, two or three dimensions. Ncolumnas must already hold
     ''' 1, 2 or 3, because every branch below depends on it.
     ''' </summary>
-    Private Function Inicio(ByVal Articulo As ArticleItem, ByVal CodD26 As Decimal, ByVal NomPadre As String, ByVal _AceptarSoloSiDiferenteDeCero As Boolean, ByVal _AceptarSoloPositivo As Boolean) As Boolean
+    Private Function Inicio(ByVal Articulo As ArticuloMantenimiento, ByVal CodD26 As Decimal, ByVal NomPadre As String, ByVal _AceptarSoloSiDiferenteDeCero As Boolean, ByVal _AceptarSoloPositivo As Boolean) As Boolean
 
         ' ---- Carga Etiqueta y Titulos tablas.  Prepara relaciones ----
 

@@ -2,7 +2,7 @@ Imports CapaUtil
 Imports Infragistics.Win.UltraWinGrid
 Imports Traducs.Traducs
 
-Partial Public Class ArticleForm
+Partial Public Class ArticleForm3
     Inherits CapaUtil.zFormBase
     Implements IDesignedForm
 
@@ -13,7 +13,7 @@ Partial Public Class ArticleForm
     ''' The helpers of one field must name the same table. The grid section afterwards depends on
     ''' the version and on feature flags.
     ''' </summary>
-    Private Sub ConfiguracionFrame()
+    Private Sub ConfiguracionFrame() Handles Me.cfg_ConfigurarControles
 
         ' The labels follow EsModoBaresOHosteleria while their combos follow PermitirForzarIVA.
         ' The two visibilities are set independently.
@@ -142,9 +142,9 @@ Partial Public Class ArticleForm
         CaSugerenciaBuscar.Cfg02_TablaSQL = "Sugerencias"
         CaSugerenciaBuscar.Cfg03_ColumnasSQL = "Codigo,Descripcion"
 
-        QualaVik.Cfg01_ControlEnlace = Codigo_Marca
-        QualaVik.Cfg02_TablaSQL = "Marcas"
-        QualaVik.Cfg03_ColumnasSQL = "Codigo,Descripcion"
+        MarcaBuscar.Cfg01_ControlEnlace = Codigo_Marca
+        MarcaBuscar.Cfg02_TablaSQL = "Marcas"
+        MarcaBuscar.Cfg03_ColumnasSQL = "Codigo,Descripcion"
         Codigo_ConfigGuardarropaBuscar.Cfg01_ControlEnlace = Codigo_ConfigGuardarropa
         Codigo_ConfigGuardarropaBuscar.Cfg02_TablaSQL = "ConfigGuardarropa"
         Codigo_ConfigGuardarropaBuscar.Cfg03_ColumnasSQL = "Codigo,Descripcion"
@@ -159,16 +159,16 @@ Partial Public Class ArticleForm
 
         'Tablas colgadas
         MtoMarca.Cfg01_ControlEnlace = Codigo_Marca
-        MtoMarca.Cfg02_FormMto = GetType(BrandForm)
+        MtoMarca.Cfg02_FormMto = GetType(MarcasForm)
 
         MtoTemporada.Cfg01_ControlEnlace = Temporada
-        MtoTemporada.Cfg02_FormMto = GetType(SeasonForm)
+        MtoTemporada.Cfg02_FormMto = GetType(SeasonsForm)
         MtoConfigGuardarropa.Cfg01_ControlEnlace = Codigo_ConfigGuardarropa
-        MtoConfigGuardarropa.Cfg02_FormMto = GetType(CloakroomConfigForm)
+        MtoConfigGuardarropa.Cfg02_FormMto = GetType(ConfigWardrobeForm)
         MtoTipoArticulo.Cfg01_ControlEnlace = Codigo_TipoArticulo
-        MtoTipoArticulo.Cfg02_FormMto = GetType(ArticleTypeForm)
+        MtoTipoArticulo.Cfg02_FormMto = GetType(ArticleTypesForm)
         MtoIVA_Venta.Cfg01_ControlEnlace = Codigo_IVA_Venta
-        MtoIVA_Venta.Cfg02_FormMto = GetType(VatForm)
+        MtoIVA_Venta.Cfg02_FormMto = GetType(IvaForm)
 
         'Mapeo de tablas colgadas con lookups SQL
         Codigo_MarcaLabelLookup.Cfg01_ControlEnlace = Codigo_Marca
@@ -212,7 +212,7 @@ Partial Public Class ArticleForm
         Comentario_TactilLabelLookup.Cfg02_TablaSQL = "PerfilesDeComentarios"
         Comentario_TactilLabelLookup.Cfg03_ColumnasSQL = "Codigo,Descripcion"
         Comentario_TactilMto.Cfg01_ControlEnlace = Comentario_Tactil
-        Comentario_TactilMto.Cfg02_FormMto = GetType(CommentProfileForm)
+        Comentario_TactilMto.Cfg02_FormMto = GetType(CommentProfilesForm)
         Comentario_TactilLookup.Cfg01_ControlEnlace = Comentario_Tactil
         Comentario_TactilLookup.cfg02_TablaLectura = "PerfilesDeComentarios"
         Comentario_TactilLookup.cfg03_ColumnaLectura = "Codigo"
@@ -227,9 +227,9 @@ Partial Public Class ArticleForm
         ComentariosSyleNex.Cfg02_TablaSQL = "PerfilesDeComentarios"
         ComentariosSyleNex.Cfg03_ColumnasSQL = "Codigo,Descripcion"
         ComentariosJalsavelndaMto.Cfg01_ControlEnlace = PerfilComentarios_Jalsavelnda
-        ComentariosJalsavelndaMto.Cfg02_FormMto = GetType(CommentProfileForm)
+        ComentariosJalsavelndaMto.Cfg02_FormMto = GetType(CommentProfilesForm)
         ComentariosSyleNexMto.Cfg01_ControlEnlace = PerfilComentarios_SyleNex
-        ComentariosSyleNexMto.Cfg02_FormMto = GetType(CommentProfileForm)
+        ComentariosSyleNexMto.Cfg02_FormMto = GetType(CommentProfilesForm)
         ComentariosJalsavelndaLookup.Cfg01_ControlEnlace = PerfilComentarios_Jalsavelnda
         ComentariosJalsavelndaLookup.cfg02_TablaLectura = "PerfilesDeComentarios"
         ComentariosJalsavelndaLookup.cfg03_ColumnaLectura = "Codigo"
@@ -240,23 +240,23 @@ Partial Public Class ArticleForm
         ComentariosSyleNexLookup.cfg04_ColumnaMostrar = "Descripcion"
 
         FamiliaMto.Cfg01_ControlEnlace = Cod_Familia
-        FamiliaMto.Cfg02_FormMto = GetType(FamilyForm)
+        FamiliaMto.Cfg02_FormMto = GetType(FamiliasForm)
 
         CodigoAsocBonoMto.Cfg01_ControlEnlace = CodigoAsocBono
-        CodigoAsocBonoMto.Cfg02_FormMto = GetType(VoucherForm)
+        CodigoAsocBonoMto.Cfg02_FormMto = GetType(BonosForm)
         CodigoAsocTratamientoMto.Cfg01_ControlEnlace = CodigoAsocTratamiento
-        CodigoAsocTratamientoMto.Cfg02_FormMto = GetType(TreatmentForm)
+        CodigoAsocTratamientoMto.Cfg02_FormMto = GetType(TratamientosForm)
 
         PriraRex.Cfg01_ControlEnlace = Cod_SubFamilia
-        PriraRex.Cfg02_FormMto = GetType(SubfamilyForm)
+        PriraRex.Cfg02_FormMto = GetType(SubFamiliasForm)
         IVAMto.Cfg01_ControlEnlace = Cod_Iva
-        IVAMto.Cfg02_FormMto = GetType(VatForm)
+        IVAMto.Cfg02_FormMto = GetType(IvaForm)
         IVAVMto.Cfg01_ControlEnlace = Cod_IvaVentaTPV
-        IVAVMto.Cfg02_FormMto = GetType(VatForm)
+        IVAVMto.Cfg02_FormMto = GetType(IvaForm)
         IVA2Mto.Cfg01_ControlEnlace = Codigo_IVA_HosteleriaDos
-        IVA2Mto.Cfg02_FormMto = GetType(VatForm)
+        IVA2Mto.Cfg02_FormMto = GetType(IvaForm)
         ProveedorMto.Cfg01_ControlEnlace = CodigoProveedor
-        ProveedorMto.Cfg02_FormMto = GetType(SupplierForm)
+        ProveedorMto.Cfg02_FormMto = GetType(ProveedoresForm)
         DeptoMto.Cfg01_ControlEnlace = Cod_Depto_Venta
         DeptoMto.Cfg02_FormMto = GetType(DepartmentForm)
         ' Bound to SDO_Depar_Aplicar, the same field BuscarDepartamento1 searches further down,
@@ -275,9 +275,9 @@ Partial Public Class ArticleForm
         PerfilSuplementosMtoAc.Cfg02_FormMto = GetType(SupplementProfileForm)
 
         FastFoodMto.Cfg01_ControlEnlace = CodigoAsocFastFood
-        FastFoodMto.Cfg02_FormMto = GetType(FastFoodDefinitionForm)
+        FastFoodMto.Cfg02_FormMto = GetType(FastFoodsForm)
         SugerenciasMto.Cfg01_ControlEnlace = CodigoAsocSugerencias
-        SugerenciasMto.Cfg02_FormMto = GetType(SuggestionForm)
+        SugerenciasMto.Cfg02_FormMto = GetType(SuggestionsForm)
 
         FamiliaLookup.Cfg01_ControlEnlace = Cod_Familia
         FamiliaLookup.cfg02_TablaLectura = "Familias"
@@ -350,7 +350,7 @@ Partial Public Class ArticleForm
         PApoyo_Tactil_SetaBuscar.Cfg02_TablaSQL = "MaxiPantalla_Cabecera"
         PApoyo_Tactil_SetaBuscar.Cfg03_ColumnasSQL = "Codigo,Descripcion"
         PApoyo_Tactil_SetaMantenimiento.Cfg01_ControlEnlace = PApoyo_Tactil_SetaMaxiPantalla
-        PApoyo_Tactil_SetaMantenimiento.Cfg02_FormMto = GetType(MaxiScreenForm)
+        PApoyo_Tactil_SetaMantenimiento.Cfg02_FormMto = GetType(MaxiPantallaEditorForm)
         PApoyo_Tactil_SetaLabelLookup.Cfg01_ControlEnlace = PApoyo_Tactil_SetaMaxiPantalla
         PApoyo_Tactil_SetaLabelLookup.cfg02_TablaLectura = "MaxiPantalla_Cabecera"
         PApoyo_Tactil_SetaLabelLookup.cfg03_ColumnaLectura = "Codigo"
@@ -485,8 +485,8 @@ Partial Public Class ArticleForm
                 ' The translated text is a format string whose {0} receives the short tax name
                 ' from TaxContext. The caption therefore follows the configured tax rather than a
                 ' fixed name.
-                .Columns("Precio_Sin_IVA").Header.Caption = String.Format(Traduc(2574), TaxContext.TaxInfo.Nombre_Impuesto_Corto)
-                .Columns("Precio_Con_IVA").Header.Caption = String.Format(Traduc(2573), TaxContext.TaxInfo.Nombre_Impuesto_Corto)
+                .Columns("Precio_Sin_IVA").Header.Caption = String.Format(Traduc(2574), AppState.GeneralParams.Nombre_Impuesto_Corto)
+                .Columns("Precio_Con_IVA").Header.Caption = String.Format(Traduc(2573), AppState.GeneralParams.Nombre_Impuesto_Corto)
                 .Columns("Dto1").Header.Caption = Traduc(3317)
                 .Columns("Dto2").Header.Caption = Traduc(3318)
                 ' The number is appended directly after the translated text with no space. The PVP
@@ -579,7 +579,7 @@ Partial Public Class ArticleForm
         BuscarLotesPerfiles.Cfg02_TablaSQL = "Lotes_Perfiles"
         BuscarLotesPerfiles.Cfg03_ColumnasSQL = "Perfil,Nombre"
         Mto_Lote_Trazabilidad_Perfil.Cfg01_ControlEnlace = ULote_Trazabilidad_Origen
-        Mto_Lote_Trazabilidad_Perfil.Cfg02_FormMto = GetType(LotProfileForm)
+        Mto_Lote_Trazabilidad_Perfil.Cfg02_FormMto = GetType(LotesPerfilesForm)
         Lkp_Lote_Trazabilidad_Perfil.Cfg01_ControlEnlace = ULote_Trazabilidad_Origen
         Lkp_Lote_Trazabilidad_Perfil.cfg02_TablaLectura = "Lotes_Perfiles"
         Lkp_Lote_Trazabilidad_Perfil.cfg03_ColumnaLectura = "Perfil"

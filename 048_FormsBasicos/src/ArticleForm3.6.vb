@@ -1,41 +1,41 @@
-Partial Class ArticleForm
+Partial Class ArticleForm3
     Implements IDesignedForm
 
     ''' <summary>
     ''' Offers to push the current article to the terminal sales profiles linked to it, or to its
     ''' sales department, and saves each profile that is updated.
     ''' </summary>
-    Private Sub UpdateArticleProfiles()
+    Private Sub UpdateArticleProfiles() Handles Me.cfg_DespuesDeGrabarRegistro
         Dim drPerfil As CapaDatos.DsPerfilesArticulos.Articulos_PerfilRow
         Dim dt As New CapaDatos.DsPerfilesArticulos.Articulos_PerfilDataTable
         Dim bpMantenimiento As Integer
 
-        ' AskMode sets this mode. From the branches below: 1 changes nothing, 2 lets the user pick
+        ' SeleccionarAsignacionPerfil sets this mode. From the branches below: 1 changes nothing, 2 lets the user pick
         ' profiles, and 3 updates every linked profile. Any other value, including 0, applies
         ' nothing.
         bpMantenimiento = 0
         ' The department branch below runs only when this test fails, which means the article is
         ' inactive and also sellable at the terminal.
-        If Articulo.Current.Articulo_Inactivo = False _
-            OrElse Articulo.Current.Es_Articulo_Vendible_TPV = False Then
+        If Articulo.Article.Articulo_Inactivo = False _
+            OrElse Articulo.Article.Es_Articulo_Vendible_TPV = False Then
 
             Dim ta As New CapaUtil.zTableAdapter
-            ta.Fill(dt, , "Articulos_Perfil", "Cod_Articulo = " & Articulo.Current.Codigo.ToString, , False)
+            ta.Fill(dt, "*", "Articulos_Perfil", "Cod_Articulo = " & Articulo.Article.Codigo.ToString, , False)
 
             ' With no profile linked to the article, the user is not asked anything.
             If dt.Rows.Count > 0 Then
 
-                Using frmPreguntar As New ApplyModeDialog
-                    frmPreguntar.AskMode(bpMantenimiento, False, True, False, True, False)
+                Using frmPreguntar As New ActionButtonsForm
+                    frmPreguntar.SeleccionarAsignacionPerfil(bpMantenimiento, False, True, False, True, False)
                 End Using
 
                 If bpMantenimiento <> 1 Then
 
-                    Dim zmPerfil As New ProfileMaintenance(True)
+                    Dim zmPerfil As New ProfileLineValidator(True)
 
                     If bpMantenimiento = 2 Then
 
-                        Using frmSelecPerfiles As New TerminalSelector
+                        Using frmSelecPerfiles As New ProfileSelectionForm
 
                             Dim dtTemp As New DataTable
                             Dim taT As New CapaUtil.zTableAdapter
@@ -57,10 +57,10 @@ Partial Class ArticleForm
                                     strDatos = strDatos & " OR Codigo = " & drPerfil.Perfil.ToString
                                 End If
                             Next
-                            taT.Fill(dtTemp, , "Perfiles_Terminal", strDatos, , False)
+                            taT.Fill(dtTemp, "*", "Perfiles_Terminal", strDatos, , False)
 
 
-                            Perfiles = frmSelecPerfiles.SelectProfiles(Traducs.Traducs.Traduc(5331), dtTemp)
+                            Perfiles = frmSelecPerfiles.CuadroSeleccionPerfil(Traducs.Traducs.Traduc(5331), dtTemp)
 
                             ' Cancelling the selector ends the whole method; the Using block still
                             ' disposes the form.
@@ -70,7 +70,7 @@ Partial Class ArticleForm
                                 ' A profile that Leer cannot read is skipped without notice, and
                                 ' the rest are still saved.
                                 If zmPerfil.Leer(Perfiles(i).ToString) = True Then
-                                    zmPerfil.ApplyArticle(Articulo.Current)
+                                    zmPerfil.CopiarDatosArticulo(Articulo.Article)
                                     zmPerfil.Grabar(, True)
                                 End If
 
@@ -86,7 +86,7 @@ Partial Class ArticleForm
                         For i = 0 To aSelect.Length - 1
                             drPerfil = aSelect(i)
                             If zmPerfil.Leer(drPerfil.Perfil) = True Then
-                                zmPerfil.ApplyArticle(Articulo.Current)
+                                zmPerfil.CopiarDatosArticulo(Articulo.Article)
                                 zmPerfil.Grabar(, True)
                             End If
 
@@ -95,28 +95,28 @@ Partial Class ArticleForm
 
                 End If
 
-            ElseIf Articulo.Current.Es_Articulo_Vendible_TPV = True Then
+            ElseIf Articulo.Article.Es_Articulo_Vendible_TPV = True Then
 
-                Using frmPreguntar As New ApplyModeDialog
-                    ' This branch asks with different AskMode options from the article branch.
-                    frmPreguntar.AskMode(bpMantenimiento, False, True, True, False, False)
+                Using frmPreguntar As New ActionButtonsForm
+                    ' This branch asks with different SeleccionarAsignacionPerfil options from the article branch.
+                    frmPreguntar.SeleccionarAsignacionPerfil(bpMantenimiento, False, True, True, False, False)
                 End Using
 
                 If bpMantenimiento <> 1 Then
 
-                    Dim zmPerfil As New ProfileMaintenance(True)
+                    Dim zmPerfil As New ProfileLineValidator(True)
                     Dim dtDepto As New CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesDataTable
                     Dim drDepto As CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesRow
                     Dim dtSubDepto As New CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable
                     Dim drSubDepto As CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesRow
                     ' Profiles come from two tables: those linked to the department itself and
                     ' those linked to it as a subdepartment.
-                    ta.Fill(dtDepto, , "Departamentos_Perfiles", "Cod_Departamento = " & Articulo.Current.Cod_Depto_Venta.ToString, , False)
-                    ta.Fill(dtSubDepto, , "DepartamentosAsociados_Perfiles", "SubDepartamento = " & Articulo.Current.Cod_Depto_Venta.ToString, , False)
+                    ta.Fill(dtDepto, "*", "Departamentos_Perfiles", "Cod_Departamento = " & Articulo.Article.Cod_Depto_Venta.ToString, , False)
+                    ta.Fill(dtSubDepto, "*", "DepartamentosAsociados_Perfiles", "SubDepartamento = " & Articulo.Article.Cod_Depto_Venta.ToString, , False)
 
                     If bpMantenimiento = 2 Then
 
-                        Using frmSelecPerfiles As New TerminalSelector
+                        Using frmSelecPerfiles As New ProfileSelectionForm
 
                             Dim dtTemp As New DataTable
                             Dim taT As New CapaUtil.zTableAdapter
@@ -128,7 +128,7 @@ Partial Class ArticleForm
 
                             ' Rows from both tables are merged into a single filter, so the
                             ' selector lists the profiles of both links together.
-                            aSelect = dtDepto.Select("Cod_Departamento = " & Articulo.Current.Cod_Depto_Venta.ToString)
+                            aSelect = dtDepto.Select("Cod_Departamento = " & Articulo.Article.Cod_Depto_Venta.ToString)
                             For i = 0 To aSelect.Length - 1
                                 drDepto = aSelect(i)
                                 If strDatos = "" Then
@@ -138,7 +138,7 @@ Partial Class ArticleForm
                                 End If
                             Next
 
-                            aSelect = dtSubDepto.Select("SubDepartamento = " & Articulo.Current.Cod_Depto_Venta.ToString)
+                            aSelect = dtSubDepto.Select("SubDepartamento = " & Articulo.Article.Cod_Depto_Venta.ToString)
                             For i = 0 To aSelect.Length - 1
                                 drSubDepto = aSelect(i)
                                 If strDatos = "" Then
@@ -148,10 +148,10 @@ Partial Class ArticleForm
                                 End If
                             Next
 
-                            taT.Fill(dtTemp, , "Perfiles_Terminal", strDatos, , False)
+                            taT.Fill(dtTemp, "*", "Perfiles_Terminal", strDatos, , False)
 
 
-                            Perfiles = frmSelecPerfiles.SelectProfiles(Traducs.Traducs.Traduc(5331), dtTemp)
+                            Perfiles = frmSelecPerfiles.CuadroSeleccionPerfil(Traducs.Traducs.Traduc(5331), dtTemp)
 
                             If Perfiles Is Nothing Then Exit Sub
                             For i = 0 To Perfiles.GetUpperBound(0)
@@ -163,9 +163,9 @@ Partial Class ArticleForm
                                     drDepto = aSelect(k)
                                     If zmPerfil.Leer(Perfiles(i).ToString) = True Then
                                         ' The department branch always passes True as the second
-                                        ' ApplyArticle argument, while the article branch leaves
+                                        ' CopiarDatosArticulo argument, while the article branch leaves
                                         ' it out.
-                                        zmPerfil.ApplyArticle(Articulo.Current, True)
+                                        zmPerfil.CopiarDatosArticulo(Articulo.Article, True)
                                         zmPerfil.Grabar(, True)
                                     End If
                                 Next
@@ -174,7 +174,7 @@ Partial Class ArticleForm
                                 For k = 0 To aSelect.Length - 1
                                     drSubDepto = aSelect(k)
                                     If zmPerfil.Leer(Perfiles(i).ToString) = True Then
-                                        zmPerfil.ApplyArticle(Articulo.Current, True)
+                                        zmPerfil.CopiarDatosArticulo(Articulo.Article, True)
                                         zmPerfil.Grabar(, True)
                                     End If
                                 Next
@@ -191,7 +191,7 @@ Partial Class ArticleForm
                         For i = 0 To aSelect.Length - 1
                             drDepto = aSelect(i)
                             If zmPerfil.Leer(drDepto.Perfil) = True Then
-                                zmPerfil.ApplyArticle(Articulo.Current, True)
+                                zmPerfil.CopiarDatosArticulo(Articulo.Article, True)
                                 zmPerfil.Grabar(, True)
                             End If
 
@@ -201,7 +201,7 @@ Partial Class ArticleForm
                         For i = 0 To aSelect.Length - 1
                             drSubDepto = aSelect(i)
                             If zmPerfil.Leer(drSubDepto.Perfil) = True Then
-                                zmPerfil.ApplyArticle(Articulo.Current, True)
+                                zmPerfil.CopiarDatosArticulo(Articulo.Article, True)
                                 zmPerfil.Grabar(, True)
                             End If
 

@@ -1,6 +1,13 @@
-Partial Public Class ArticleForm
+Partial Public Class ArticleForm3
     Inherits CapaUtil.zFormBase
     Implements IDesignedForm
+
+    Private Sub ActivateTable(ByVal c As CapaUtil.zFormBase.zClsMtoCfgForm) Handles Me.cfg_ActivarTabla
+        ' The form edits the article maintenance object over its DataSet and header binding source.
+        c.Ref_Mto = Articulo
+        c.Ref_DataSet = DsArticulos
+        c.AddBs(ArticulosBindingSource)
+    End Sub
 
     ''' <summary>
     ''' Registers every control of the article screen with T, giving each one a TipoRes, an optional
@@ -10,7 +17,7 @@ Partial Public Class ArticleForm
     ''' restriction objects here are locals or form fields that several controls can share, so
     ''' changing one object changes every control that receives it.
     ''' </summary>
-    Private Sub ConfigureFields(ByVal T As CapaUtil.zClsFoco)
+    Private Sub ConfigureFields(ByVal T As CapaUtil.zClsFoco) Handles Me.cfg_OrdenControles
         Dim Restriccion_Precision5 As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Unidades)
         Restriccion_Precision5.Precision = 5
         ' Sets only the search over Articulos and no GridInfo_ values. Picking a code in
@@ -103,7 +110,7 @@ Partial Public Class ArticleForm
         Dim Restriccion_Numero_DecimalesUds As New CapaUtil.zClsRestriccion(CapaUtil.zModTipos.TipoRes.Numerico9)
         Restriccion_Numero_DecimalesUds.Scale = 3
 
-        T.Add(Articulo, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
+        T.Add(Codigo, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
         T.Add(Descripcion_ProductoUltraTextEditor, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
         T.Add(Codigo_FamiliaCombo, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
         T.Add(Codigo_SubfamiliaCombo, CapaUtil.zModTipos.TipoRes.Texto, Nothing, Nothing)
