@@ -9,6 +9,23 @@ Partial Class ProductEditForm
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container
+        Me.Codigo_FamiliaUltraTextEditor = New CapaUtil.TellaNoEditorTexto
+        Me.Codigo_SubfamiliaUltraTextEditor = New CapaUtil.TellaNoEditorTexto
+        Me.Orden_CocinaUltraTextEditor = New CapaUtil.TellaNoEditorTexto
+        Me.TipoUltraOptionSet = New CapaUtil.TellaNoEditorOption
+        Me.ReferenciaUltraTextEditor = New CapaUtil.TellaNoEditorTexto
+        Me.Es_Opcion_1UltraCheckEditor = New CapaUtil.TellaNoEditorCheck
+        Me.Es_Opcion_2UltraCheckEditor = New CapaUtil.TellaNoEditorCheck
+        Me.Es_Opcion_3UltraCheckEditor = New CapaUtil.TellaNoEditorCheck
+        Me.Es_Opcion_4UltraCheckEditor = New CapaUtil.TellaNoEditorCheck
+        Me.Codigo_GrupoUltraTextEditor = New CapaUtil.TellaNoEditorTexto
+        Me.Codigo_SeccionUltraTextEditor = New CapaUtil.TellaNoEditorTexto
+        Me.Tipo_RecetaUltraOptionSet = New CapaUtil.TellaNoEditorOption
+        Me.Tipo_PedidoUltraOptionSet = New CapaUtil.TellaNoEditorOption
+        Me.Es_Modificable_CombinadoUltraCheckEditor = New CapaUtil.TellaNoEditorCheck
+        Me.Codigo_Asociacion_CombinadoUltraTextEditor = New CapaUtil.TellaNoEditorTexto
+        Me.Descripcion_Asociacion_CombinadoUltraTextEditor = New CapaUtil.TellaNoEditorTexto
+        Me.Lineas_CombinadoUltraGrid = New CapaUtil.TellaNoGrid
         Dim Appearance1 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance2 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
         Dim Appearance3 As Infragistics.Win.Appearance = New Infragistics.Win.Appearance
@@ -3019,6 +3036,125 @@ Partial Class ProductEditForm
         Me.LblUltimaModificacion.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         Me.LblUltimaModificacion.Visible = False
         '
+        'Codigo_FamiliaUltraTextEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Codigo_FamiliaUltraTextEditor)
+        Me.Codigo_FamiliaUltraTextEditor.Location = New System.Drawing.Point(8, 420)
+        Me.Codigo_FamiliaUltraTextEditor.Name = "Codigo_FamiliaUltraTextEditor"
+        Me.Codigo_FamiliaUltraTextEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Codigo_SubfamiliaUltraTextEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Codigo_SubfamiliaUltraTextEditor)
+        Me.Codigo_SubfamiliaUltraTextEditor.Location = New System.Drawing.Point(213, 420)
+        Me.Codigo_SubfamiliaUltraTextEditor.Name = "Codigo_SubfamiliaUltraTextEditor"
+        Me.Codigo_SubfamiliaUltraTextEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Orden_CocinaUltraTextEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Orden_CocinaUltraTextEditor)
+        Me.Orden_CocinaUltraTextEditor.Location = New System.Drawing.Point(418, 420)
+        Me.Orden_CocinaUltraTextEditor.Name = "Orden_CocinaUltraTextEditor"
+        Me.Orden_CocinaUltraTextEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'TipoUltraOptionSet
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.TipoUltraOptionSet)
+        Me.TipoUltraOptionSet.Location = New System.Drawing.Point(623, 420)
+        Me.TipoUltraOptionSet.Name = "TipoUltraOptionSet"
+        Me.TipoUltraOptionSet.Size = New System.Drawing.Size(200, 22)
+        '
+        'ReferenciaUltraTextEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.ReferenciaUltraTextEditor)
+        Me.ReferenciaUltraTextEditor.Location = New System.Drawing.Point(8, 446)
+        Me.ReferenciaUltraTextEditor.Name = "ReferenciaUltraTextEditor"
+        Me.ReferenciaUltraTextEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Es_Opcion_1UltraCheckEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Es_Opcion_1UltraCheckEditor)
+        Me.Es_Opcion_1UltraCheckEditor.Location = New System.Drawing.Point(213, 446)
+        Me.Es_Opcion_1UltraCheckEditor.Name = "Es_Opcion_1UltraCheckEditor"
+        Me.Es_Opcion_1UltraCheckEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Es_Opcion_2UltraCheckEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Es_Opcion_2UltraCheckEditor)
+        Me.Es_Opcion_2UltraCheckEditor.Location = New System.Drawing.Point(418, 446)
+        Me.Es_Opcion_2UltraCheckEditor.Name = "Es_Opcion_2UltraCheckEditor"
+        Me.Es_Opcion_2UltraCheckEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Es_Opcion_3UltraCheckEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Es_Opcion_3UltraCheckEditor)
+        Me.Es_Opcion_3UltraCheckEditor.Location = New System.Drawing.Point(623, 446)
+        Me.Es_Opcion_3UltraCheckEditor.Name = "Es_Opcion_3UltraCheckEditor"
+        Me.Es_Opcion_3UltraCheckEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Es_Opcion_4UltraCheckEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Es_Opcion_4UltraCheckEditor)
+        Me.Es_Opcion_4UltraCheckEditor.Location = New System.Drawing.Point(8, 472)
+        Me.Es_Opcion_4UltraCheckEditor.Name = "Es_Opcion_4UltraCheckEditor"
+        Me.Es_Opcion_4UltraCheckEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Codigo_GrupoUltraTextEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Codigo_GrupoUltraTextEditor)
+        Me.Codigo_GrupoUltraTextEditor.Location = New System.Drawing.Point(213, 472)
+        Me.Codigo_GrupoUltraTextEditor.Name = "Codigo_GrupoUltraTextEditor"
+        Me.Codigo_GrupoUltraTextEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Codigo_SeccionUltraTextEditor
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Codigo_SeccionUltraTextEditor)
+        Me.Codigo_SeccionUltraTextEditor.Location = New System.Drawing.Point(418, 472)
+        Me.Codigo_SeccionUltraTextEditor.Name = "Codigo_SeccionUltraTextEditor"
+        Me.Codigo_SeccionUltraTextEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Tipo_RecetaUltraOptionSet
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Tipo_RecetaUltraOptionSet)
+        Me.Tipo_RecetaUltraOptionSet.Location = New System.Drawing.Point(623, 472)
+        Me.Tipo_RecetaUltraOptionSet.Name = "Tipo_RecetaUltraOptionSet"
+        Me.Tipo_RecetaUltraOptionSet.Size = New System.Drawing.Size(200, 22)
+        '
+        'Tipo_PedidoUltraOptionSet
+        '
+        Me.UltraTabPageControl25.Controls.Add(Me.Tipo_PedidoUltraOptionSet)
+        Me.Tipo_PedidoUltraOptionSet.Location = New System.Drawing.Point(8, 498)
+        Me.Tipo_PedidoUltraOptionSet.Name = "Tipo_PedidoUltraOptionSet"
+        Me.Tipo_PedidoUltraOptionSet.Size = New System.Drawing.Size(200, 22)
+        '
+        'Es_Modificable_CombinadoUltraCheckEditor
+        '
+        Me.UltraTabPageControl28.Controls.Add(Me.Es_Modificable_CombinadoUltraCheckEditor)
+        Me.Es_Modificable_CombinadoUltraCheckEditor.Location = New System.Drawing.Point(8, 420)
+        Me.Es_Modificable_CombinadoUltraCheckEditor.Name = "Es_Modificable_CombinadoUltraCheckEditor"
+        Me.Es_Modificable_CombinadoUltraCheckEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Codigo_Asociacion_CombinadoUltraTextEditor
+        '
+        Me.UltraTabPageControl28.Controls.Add(Me.Codigo_Asociacion_CombinadoUltraTextEditor)
+        Me.Codigo_Asociacion_CombinadoUltraTextEditor.Location = New System.Drawing.Point(213, 420)
+        Me.Codigo_Asociacion_CombinadoUltraTextEditor.Name = "Codigo_Asociacion_CombinadoUltraTextEditor"
+        Me.Codigo_Asociacion_CombinadoUltraTextEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Descripcion_Asociacion_CombinadoUltraTextEditor
+        '
+        Me.UltraTabPageControl28.Controls.Add(Me.Descripcion_Asociacion_CombinadoUltraTextEditor)
+        Me.Descripcion_Asociacion_CombinadoUltraTextEditor.Location = New System.Drawing.Point(418, 420)
+        Me.Descripcion_Asociacion_CombinadoUltraTextEditor.Name = "Descripcion_Asociacion_CombinadoUltraTextEditor"
+        Me.Descripcion_Asociacion_CombinadoUltraTextEditor.Size = New System.Drawing.Size(200, 22)
+        '
+        'Lineas_CombinadoUltraGrid
+        '
+        Me.UltraTabPageControl28.Controls.Add(Me.Lineas_CombinadoUltraGrid)
+        Me.Lineas_CombinadoUltraGrid.Location = New System.Drawing.Point(8, 300)
+        Me.Lineas_CombinadoUltraGrid.Name = "Lineas_CombinadoUltraGrid"
+        Me.Lineas_CombinadoUltraGrid.Size = New System.Drawing.Size(820, 180)
+        '
         'FormArticulosLite
         '
         Me.ClientSize = New System.Drawing.Size(977, 674)
@@ -3376,6 +3512,23 @@ Partial Class ProductEditForm
     Friend WithEvents Panel3 As System.Windows.Forms.Panel
     Friend WithEvents PerfilSuplementosBindingSource1 As System.Windows.Forms.BindingSource
     Friend WithEvents UltimoCodigo As System.Windows.Forms.Label
+    Friend WithEvents Codigo_FamiliaUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Codigo_SubfamiliaUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Orden_CocinaUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents TipoUltraOptionSet As CapaUtil.TellaNoEditorOption
+    Friend WithEvents ReferenciaUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Es_Opcion_1UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Opcion_2UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Opcion_3UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Es_Opcion_4UltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Codigo_GrupoUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Codigo_SeccionUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Tipo_RecetaUltraOptionSet As CapaUtil.TellaNoEditorOption
+    Friend WithEvents Tipo_PedidoUltraOptionSet As CapaUtil.TellaNoEditorOption
+    Friend WithEvents Es_Modificable_CombinadoUltraCheckEditor As CapaUtil.TellaNoEditorCheck
+    Friend WithEvents Codigo_Asociacion_CombinadoUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Descripcion_Asociacion_CombinadoUltraTextEditor As CapaUtil.TellaNoEditorTexto
+    Friend WithEvents Lineas_CombinadoUltraGrid As CapaUtil.TellaNoGrid
     Friend WithEvents LblUltimaModificacion As System.Windows.Forms.Label
 
 End Class

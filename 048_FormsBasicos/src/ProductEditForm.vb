@@ -5,6 +5,19 @@ Partial Public Class ProductEditForm
 
 #Region " Atributos "
 #Region "Atributos No visuales"
+    ' Price restrictions shared by the second to fifth price of each row (sale prices, each
+    ' portion, the combination's base and optional prices).
+    Private RestriccionPVP As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionProporcion2 As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionProporcion3 As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionProporcion4 As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionProporcion5 As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionProporcion6 As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionProporcion7 As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionProporcion8 As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionProporcion9 As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionCombinado As New zClsRestriccion(zModTipos.TipoRes.Precio)
+    Private RestriccionCombinadoOpcional As New zClsRestriccion(zModTipos.TipoRes.Precio)
 
 #End Region
 
@@ -17,18 +30,18 @@ Partial Public Class ProductEditForm
     ''' Registers every editable control of the form with af, together with the rule each one
     ''' follows. Registration only happens here; this method validates nothing itself.
     ''' </summary>
-    Private Sub AddFormFields(ByVal af As zClsFoco)
+    Private Sub AddFormFields(ByVal af As zClsFoco) Handles Me.cfg_OrdenControles
 
-        af.Add(CodigoUltraTextEditor)
-        af.Add(DescripcionUltraTextEditor)
+        af.Add(CodigoUltraMaskedEdit)
+        af.Add(DescripcionUltraMaskedEdit)
         af.Add(Codigo_FamiliaUltraTextEditor)
         af.Add(Codigo_SubfamiliaUltraTextEditor)
         af.Add(Descripcion_AbreviadaUltraTextEditor)
         af.Add(Descripcion_TicketUltraTextEditor)
         af.Add(Descripcion_DisplayUltraTextEditor)
         af.Add(Descripcion_CocinaUltraTextEditor)
-        af.Add(Codigo_IvaUltraTextEditor)
-        af.Add(Codigo_ImpresoraUltraTextEditor)
+        af.Add(Codigo_IVA_VentaUltraMaskedEdit)
+        af.Add(Impresora_AuxEditorTexto)
         af.Add(Orden_CocinaUltraTextEditor)
         af.Add(Color_FondoUltraColorPicker)
         af.Add(Color_LetraUltraColorPicker)
@@ -134,22 +147,22 @@ Partial Public Class ProductEditForm
         af.Add(PVP4_Proporcion_9UltraMaskedEdit, Nothing, , RestriccionProporcion9)
         af.Add(PVP5_Proporcion_9UltraMaskedEdit, Nothing, , RestriccionProporcion9)
 
-        af.Add(Es_Activar_CombinadoUltraCheckEditor)
+        af.Add(Es_CombinableUltraCheckEditor)
         af.Add(Descripcion_CombinadoUltraTextEditor)
 
         ' The combo prices follow the portion pattern. The optional combo prices use a separate
         ' restriction, so the two price rows can be ruled apart.
-        af.Add(PVP1_CombinadoUltraMaskedEdit, zModTipos.TipoRes.Precio)
-        af.Add(PVP2_CombinadoUltraMaskedEdit, Nothing, , RestriccionCombinado)
-        af.Add(PVP3_CombinadoUltraMaskedEdit, Nothing, , RestriccionCombinado)
-        af.Add(PVP4_CombinadoUltraMaskedEdit, Nothing, , RestriccionCombinado)
-        af.Add(PVP5_CombinadoUltraMaskedEdit, Nothing, , RestriccionCombinado)
+        af.Add(Precio_Base_Combinado_1UltraMaskedEdit, zModTipos.TipoRes.Precio)
+        af.Add(Precio_Base_Combinado_2UltraMaskedEdit, Nothing, , RestriccionCombinado)
+        af.Add(Precio_Base_Combinado_3UltraMaskedEdit, Nothing, , RestriccionCombinado)
+        af.Add(Precio_Base_Combinado_4UltraMaskedEdit, Nothing, , RestriccionCombinado)
+        af.Add(Precio_Base_Combinado_5UltraMaskedEdit, Nothing, , RestriccionCombinado)
 
-        af.Add(PVP1_Combinado_OpcionalUltraMaskedEdit, zModTipos.TipoRes.Precio)
-        af.Add(PVP2_Combinado_OpcionalUltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
-        af.Add(PVP3_Combinado_OpcionalUltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
-        af.Add(PVP4_Combinado_OpcionalUltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
-        af.Add(PVP5_Combinado_OpcionalUltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
+        af.Add(Precio_Aux_Combinado_1UltraMaskedEdit, zModTipos.TipoRes.Precio)
+        af.Add(Precio_Aux_Combinado_2UltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
+        af.Add(Precio_Aux_Combinado_3UltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
+        af.Add(Precio_Aux_Combinado_4UltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
+        af.Add(Precio_Aux_Combinado_5UltraMaskedEdit, Nothing, , RestriccionCombinadoOpcional)
 
         af.Add(Obligatoriedad_CombinadoUltraOptionSet, , 3)
         af.Add(Es_Modificable_CombinadoUltraCheckEditor)
