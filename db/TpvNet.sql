@@ -19,6 +19,32 @@ CREATE TABLE [dbo].[Agencias_Transporte] (
 )
 GO
 
+CREATE TABLE [dbo].[Almacenes_Virtuales] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Almacenes_Virtuales] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Almacenes_Virtuales_Articulos] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Linea] decimal(9, 0) NOT NULL,
+    [Articulo] decimal(9, 0) NULL,
+    [Valor_Inicial] decimal(18, 4) NULL,
+    [Valor_Aviso] decimal(18, 4) NULL,
+    [AvisarEnVentas] bit NULL,
+    CONSTRAINT [PK_Almacenes_Virtuales_Articulos] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
+CREATE TABLE [dbo].[Almacenes_Virtuales_Terminales] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Linea] decimal(9, 0) NOT NULL,
+    [Terminal] decimal(9, 0) NULL,
+    CONSTRAINT [PK_Almacenes_Virtuales_Terminales] PRIMARY KEY ([Codigo], [Linea])
+)
+GO
+
 CREATE TABLE [dbo].[AlbaranesC_Cabecera] (
     [Serie_Albaran] varchar(6) NOT NULL,
     [Codigo] decimal(6, 0) NOT NULL,
@@ -1171,6 +1197,13 @@ CREATE TABLE [dbo].[Articulos_TyC_Stock] (
 )
 GO
 
+CREATE TABLE [dbo].[Avisos_Cocina] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    CONSTRAINT [PK_Avisos_Cocina] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Autocomanda_Mensajes] (
     [Codigo_Terminal] int NULL,
     [Tipo] int NULL,
@@ -2108,6 +2141,14 @@ CREATE TABLE [dbo].[Comentarios] (
 )
 GO
 
+CREATE TABLE [dbo].[Comentarios_Abonos_Anulaciones] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Tipo_Comentario] decimal(9, 0) NULL,
+    CONSTRAINT [PK_Comentarios_Abonos_Anulaciones] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[ComuConfig] (
     [Codigo] decimal(6, 0) NOT NULL,
     [Tipo] decimal(3, 0) NULL,
@@ -2595,6 +2636,26 @@ CREATE TABLE [dbo].[Config_Export] (
     [Regularizaciones] bit NULL,
     [SubLineas_Documentos] bit NULL,
     CONSTRAINT [PK_Config_Export] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[Config_CierresAutomaticos] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Tipo_Cierre] decimal(9, 0) NULL,
+    [HoraActivacionProceso] datetime NULL,
+    [Terminal_QueEfectuaElCierre] decimal(9, 0) NULL,
+    [Empleado_Cierre] decimal(9, 0) NULL,
+    CONSTRAINT [PK_Config_CierresAutomaticos] PRIMARY KEY ([Codigo])
+)
+GO
+
+CREATE TABLE [dbo].[ConfigGuardarropa] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Rango_Inicial] decimal(9, 0) NULL,
+    [Rango_Final] decimal(9, 0) NULL,
+    [Tipo] decimal(9, 0) NULL,
+    CONSTRAINT [PK_ConfigGuardarropa] PRIMARY KEY ([Codigo])
 )
 GO
 
@@ -6290,6 +6351,15 @@ CREATE TABLE [dbo].[PlantillaTAC] (
 )
 GO
 
+CREATE TABLE [dbo].[TerminalesTAC] (
+    [Codigo] decimal(9, 0) NOT NULL,
+    [Descripcion] varchar(255) NULL,
+    [Cod_Comu] decimal(9, 0) NULL,
+    [Ruta_Dest] varchar(255) NULL,
+    CONSTRAINT [PK_TerminalesTAC] PRIMARY KEY ([Codigo])
+)
+GO
+
 CREATE TABLE [dbo].[Precios_Temporales] (
     [Terminal] decimal(5, 0) NULL,
     [Articulo] decimal(13, 0) NULL,
@@ -6604,6 +6674,13 @@ CREATE TABLE [dbo].[RapportEnviosPDF] (
     [MsgErrorEnEnvio] varchar(255) NULL,
     [idDocumento] varchar(255) NULL,
     CONSTRAINT [PK_RapportEnviosPDF] PRIMARY KEY ([Cod_Terminal], [FechaSistema])
+)
+GO
+
+CREATE TABLE [dbo].[RapportBD] (
+    [Fecha_Hora] datetime NULL,
+    [TipoMovimiento] varchar(255) NULL,
+    [Descripcion] varchar(255) NULL
 )
 GO
 
@@ -7340,6 +7417,15 @@ CREATE TABLE [dbo].[Stock_Utilidades] (
     [UG] decimal(14, 5) NULL,
     [Diferencia] decimal(14, 5) NULL,
     CONSTRAINT [PK_Stock_Utilidades] PRIMARY KEY ([Articulo])
+)
+GO
+
+CREATE TABLE [dbo].[StockLotes_Lineas] (
+    [Articulo] decimal(9, 0) NOT NULL,
+    [Lote] varchar(255) NOT NULL,
+    [Almacen] decimal(9, 0) NOT NULL,
+    [UdsStock] decimal(18, 4) NULL,
+    CONSTRAINT [PK_StockLotes_Lineas] PRIMARY KEY ([Articulo], [Lote], [Almacen])
 )
 GO
 
@@ -9588,6 +9674,7 @@ CREATE TABLE [dbo].[Conceptos_Caja] (
     [Concepto] varchar(40) NULL,
     [Descripcion_Apunte] varchar(40) NULL,
     [Opcion_Concepto] decimal(1, 0) NULL,
+    [FP_Defecto] decimal(9, 0) NULL,
     CONSTRAINT [PK_Conceptos_Caja] PRIMARY KEY ([Codigo])
 )
 GO
