@@ -30,7 +30,7 @@ Partial Public Class ArticulosCartaElectronicaForm
 
     End Sub
 
-    Private Sub FormArticulosCartaElectronica_BotonActualizarDatos() Handles Me.BotonActualizarDatos
+    Private Sub FormArticulosCartaElectronica_BotonActualizarDatos() Handles Me.cfg_AntesDeGrabarRegistro
 
         ' These flags are combined, so the allergens grid accepts deletes, updates and inserts
         ' together.
@@ -58,7 +58,7 @@ Partial Public Class ArticulosCartaElectronicaForm
 
     End Sub
 
-    Private Sub FormArticulosCartaElectronica_BotonBorrarRegistro() Handles Me.BotonBorrarRegistro
+    Private Sub FormArticulosCartaElectronica_BotonBorrarRegistro() Handles Me.cfg_AntesDeBorrarRegistro
         Dim Opc As String
         Call Me.ReportarFoco()
 

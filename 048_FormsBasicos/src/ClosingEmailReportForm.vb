@@ -12,7 +12,7 @@ Partial Public Class ClosingEmailReportForm
 
 #Region "INICIAR EDICION ( ULTIMAS LINEAS DEL _Load )"
 
-    Public Overrides Sub IniciarEdicion()
+    Private Sub IniciarEdicion() Handles Me.cfg_ConfigurarControles
 
         ' Adds a new row and makes it current, so every bound editor writes into it.
         Me.ConfigBindingSource.AddNew()

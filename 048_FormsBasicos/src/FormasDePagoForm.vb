@@ -7,7 +7,7 @@ Imports CapaRecursos.Recursos
 
 Public Class FormasDePagoForm
 
-    Private Sub FormasDePagoForm_Cargar() Handles Me.Cargar
+    Private Sub FormasDePagoForm_Cargar() Handles Me.Load
 
         With FormasDePagoBinding
             ' Constraints are off so the DataSet does not throw on rows with unfilled required or

@@ -21,7 +21,7 @@ Partial Public Class GraphicsAssignmentForm
 
         NewPlu.Codigo = "12"
     End Sub
-    Private Sub Carga_Gestion() Handles MyBase.CargaDatosDS
+    Private Sub Carga_Gestion() Handles MyBase.Load
         Dim ConDatosGestion As Boolean = DeptDataSet.Preparar_Datos_Gestion()
 
         DtTablaGraficos = ArticlesDataSet.Tables("ArticulosGraficos")
@@ -123,7 +123,7 @@ Partial Public Class GraphicsAssignmentForm
 
 #Region " Boton Ayuda "
 
-    Private Sub btn_ayuda_ClickFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpButton.ClickFoco
+    Private Sub btn_ayuda_ClickFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         Ayudar()
     End Sub
 
@@ -138,7 +138,7 @@ Partial Public Class GraphicsAssignmentForm
 
 #Region " Boton Borrar Pantalla "
 
-    Private Sub btn_borrar_pantalla_ClickFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearScreenButton.ClickFoco
+    Private Sub btn_borrar_pantalla_ClickFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClearScreenButton.Click
         If MessageBox.Show(Traduccion(Tr_Permiso_Plataformas.mens_wrn) _
                          , aviso, MessageBoxButtons.YesNo) = Windows.Forms.DialogResult.Yes Then
         End If
@@ -148,7 +148,7 @@ Partial Public Class GraphicsAssignmentForm
 #Region " Boton Actualizar "
 
 
-    Private Sub btn_actualizar_ClickFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshButton.ClickFoco
+    Private Sub btn_actualizar_ClickFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
         Actualizar_nuevos_Graficos()
     End Sub
 
@@ -160,7 +160,7 @@ Partial Public Class GraphicsAssignmentForm
 #End Region
 
 #Region " Boton Salir "
-    Private Sub btn_salir_ClickFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitButton.ClickFoco
+    Private Sub btn_salir_ClickFoco(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitButton.Click
         salir()
     End Sub
 

@@ -16,7 +16,7 @@ Public Class GruposMenuForm
     '   Añadir Registro
     '----------------------------------------------------------------------------------------------
 
-    Private Sub GruposMenu_Cargar(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Cargar
+    Private Sub GruposMenu_Cargar(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' This stays False until every setup step below has finished, so a failure part-way leaves
         ' the load marked as unfinished.

@@ -18,7 +18,7 @@ Public Class HotelTransferConfigForm
 
 #Region " Inicio "
 
-    Protected Overloads Overrides Sub Inicio() Handles MyBase.ShownEx
+    Private Sub Inicio() Handles Me.Shown
         Me.IdTerminal = CType(PC_Parametro, Decimal)
         With Me.ConfigDataSet
             ' Cleared first so rows from an earlier showing are not mixed with the new query.
@@ -39,15 +39,15 @@ Public Class HotelTransferConfigForm
 
 #Region " Validaciones y actualiación de datos "
 
-    Protected Overrides Sub Validaciones(ByVal Modoactual As zFormBase.enumModoFuncionamiento, ByVal CL As CapaUtil.Colecciones.Errores)
+    Private Sub Validaciones(ByRef Cancel As Boolean) Handles Me.cfg_AntesDeGrabarRegistro
 
     End Sub
 
-    Protected Overrides Sub AntesActualizarDatos()
+    Private Sub AntesActualizarDatos() Handles Me.cfg_AntesDeGrabarRegistro
 
     End Sub
 
-    Protected Overrides Sub ConsultarDatos()
+    Private Sub ConsultarDatos()
         Dim bd As New BdDatosProc
         Dim S As New CapaDatos.FuncionesSqlClient(bd)
 

@@ -10,13 +10,13 @@ Public Class LocalesForm
 
 #Region "--- >>> CONFIGURACION <<< ---"
 
-    Public Overrides Sub ConfigurarAntesDelInicializar()
+    Private Sub ConfigurarAntesDelInicializar() Handles Me.cfg_ActivarTabla
         ' Set in the before-initialize hook, so the base form already has this table when it
         ' initializes.
         Me.Cfg_TablaEHCS = cGlobal.CONST_TABLA_EHCS_BASICO_LOCALES
     End Sub
 
-    Public Overrides Sub ConfigurarDespuesDelInicializar()
+    Private Sub ConfigurarDespuesDelInicializar() Handles Me.cfg_ConfigurarControles
     End Sub
 
 #End Region

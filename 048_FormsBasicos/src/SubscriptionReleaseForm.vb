@@ -29,9 +29,8 @@ Public Class SubscriptionReleaseForm
     Situacion = pSituacion
   End Sub
 
-  Protected Overloads Overrides Sub wlT_AlCargarForm()
+  Private Sub wlT_AlCargarForm() Handles Me.Load
     ' Ajustamos los objetos del formulario.
-    MyBase.wlT_AlCargarForm()
 
     With PasswordEditor
       .TextAlign = HorizontalAlignment.Right
@@ -48,13 +47,11 @@ Public Class SubscriptionReleaseForm
     DistributorIdLabel.Text = ML(DistributorIdLabel.Text)
   End Sub
 
-  Protected Overloads Overrides Sub wHM_CargarDatosFicha()
+  Private Sub wHM_CargarDatosFicha()
     ' Actualizamos los datos de la ficha.
-    MyBase.wHM_CargarDatosFicha()
   End Sub
 
-  Protected Overloads Overrides Sub wHE_ActualizarDatosFicha(ByVal pModoFormulario As Integer)
+  Private Sub wHE_ActualizarDatosFicha(ByVal pModoFormulario As Integer)
     ' Actualizamos los datos del formulario.
-    MyBase.wHE_ActualizarDatosFicha(pModoFormulario)
   End Sub
 End Class

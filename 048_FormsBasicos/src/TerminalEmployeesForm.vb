@@ -17,8 +17,7 @@ Public Class TerminalEmployeesForm
 
 #Region " Eventos del Formulario"
 
-    Public Overrides Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs)
-        MyBase.Form_Load(sender, e)
+    Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         'VistaPrevia
         Me.CapturarVentana = True
