@@ -467,6 +467,20 @@ Partial Public Class zContenedorPLUs
             Return mFilaSeleccionada
         End Get
     End Property
+    Private mPLUMarcado As Integer = -1
+    Private mPLUSeleccActivo As zPLU
+    ''' <summary>Position among the container's controls of the PLU last clicked; -1 when none is.</summary>
+    Public ReadOnly Property PLUMarcado() As Integer
+        Get
+            Return mPLUMarcado
+        End Get
+    End Property
+    ''' <summary>The PLU last clicked; Nothing when none is.</summary>
+    Public ReadOnly Property PLUSeleccActivo() As zPLU
+        Get
+            Return mPLUSeleccActivo
+        End Get
+    End Property
 #End Region
 #Region "Propiedades PLUs Formato"
     ''' <summary>Devuelve o establece si el color de fondo de los PLUs es liso o degradado.</summary>
@@ -1157,6 +1171,8 @@ Partial Public Class zContenedorPLUs
     Private Sub EliminarPLUs()
         Dim i As Integer
         Dim c As System.Windows.Forms.Control
+        mPLUMarcado = -1
+        mPLUSeleccActivo = Nothing
         ' Goes backwards so RemoveAt does not shift the children still to be visited.
         For i = Controls.Count - 1 To 0 Step -1
             c = Controls(i)
@@ -1173,6 +1189,10 @@ Partial Public Class zContenedorPLUs
 
     End Sub
     Private Sub PluClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        If TypeOf sender Is zPLU Then
+            mPLUSeleccActivo = CType(sender, zPLU)
+            mPLUMarcado = Controls.IndexOf(mPLUSeleccActivo)
+        End If
         If Me.mModoSeleccion <> zContenedorPLUs.enumSeleccion.Nada Then
             Dim control As System.Windows.Forms.Control = CType(sender, System.Windows.Forms.Control)
             Dim indice As Integer = Controls.IndexOf(control)

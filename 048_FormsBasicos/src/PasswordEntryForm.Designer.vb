@@ -52,7 +52,7 @@ Partial Class PasswordEntryForm
         '
         'ConfirmButton
         '
-        Me.ConfirmButton.BtnKey = CapaRecursos.BotonNaranja.KeyBtnNaranja.Ninguno
+        Me.ConfirmButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.ConfirmButton.Location = New System.Drawing.Point(387, 77)
         Me.ConfirmButton.Name = "CeldasCambiarContraseña"
         Me.ConfirmButton.Size = New System.Drawing.Size(150, 33)
@@ -61,7 +61,7 @@ Partial Class PasswordEntryForm
         '
         'CancelButton
         '
-        Me.CancelButton.BtnKey = CapaRecursos.BotonNaranja.KeyBtnNaranja.Ninguno
+        Me.CancelButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.CancelButton.Location = New System.Drawing.Point(387, 114)
         Me.CancelButton.Name = "TellaNoEditorTextoDerecha_sencilleA1"
         Me.CancelButton.Size = New System.Drawing.Size(150, 33)
@@ -70,7 +70,7 @@ Partial Class PasswordEntryForm
         '
         'VerContraseñaBotonNaranja
         '
-        Me.VerContraseñaBotonNaranja.BtnKey = CapaRecursos.BotonNaranja.KeyBtnNaranja.Ninguno
+        Me.VerContraseñaBotonNaranja.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
         Me.VerContraseñaBotonNaranja.Location = New System.Drawing.Point(387, 77)
         Me.VerContraseñaBotonNaranja.Name = "VerContraseñaBotonNaranja"
         Me.VerContraseñaBotonNaranja.Size = New System.Drawing.Size(150, 33)
