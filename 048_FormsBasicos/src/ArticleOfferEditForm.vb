@@ -13,6 +13,11 @@ Imports Traducs.Traducs
 Partial Public Class ArticleOfferEditForm
 
     Private WithEvents FocusManager As zClsFoco
+    ''' <summary>
+    ''' The article whose offers the form edits (its header), the one pushed to the terminal
+    ''' profiles.
+    ''' </summary>
+    Private Articulo As New CapaDatosProcesos.ArticuloMantenimiento(False, False, False, False, False, False, False, False, False, False, False)
 
     Private ojyKeyboard As CapaUtil.zFormTeclado
     Private stateFlag As Boolean
@@ -155,10 +160,10 @@ Partial Public Class ArticleOfferEditForm
         Dim nMarcar As Integer = 0
 
         ' An inactive article that is sellable at the TPV is never propagated.
-        If Articulo.Current.Articulo_Inactivo AndAlso Articulo.Current.Es_Articulo_Vendible_TPV Then Exit Sub
+        If Articulo.Article.Articulo_Inactivo AndAlso Articulo.Article.Es_Articulo_Vendible_TPV Then Exit Sub
 
         oCapa = New zTableAdapter
-        oCapa.Fill(otAPE_P, "*", "Articulos_Perfil", "Cod_Articulo = " & Articulo.Current.Codigo.ToString, "", False, True, "")
+        oCapa.Fill(otAPE_P, "*", "Articulos_Perfil", "Cod_Articulo = " & Articulo.Article.Codigo.ToString, "", False, True, "")
         ' Per-article profile rows take precedence; the department tables are read only when none
         ' exist.
         If otAPE_P.Rows.Count > 0 Then
@@ -200,7 +205,7 @@ Partial Public Class ArticleOfferEditForm
                         ' A profile that Leer cannot read is skipped; the loop carries on with the
                         ' rest.
                         If rAPEP.Leer(listPerfiles(i).ToString) Then
-                            rAPEP.CopiarDatosArticulo(Articulo.Current)
+                            rAPEP.CopiarDatosArticulo(Articulo.Article)
                             rAPEP.Grabar(False, True, True, True)
                         End If
                     Next
@@ -209,13 +214,13 @@ Partial Public Class ArticleOfferEditForm
             ElseIf nMarcar = 3 Then
                 For Each drAPE_P In otAPE_P.Select
                     If rAPEP.Leer(drAPE_P.Perfil) Then
-                        rAPEP.CopiarDatosArticulo(Articulo.Current)
+                        rAPEP.CopiarDatosArticulo(Articulo.Article)
                         rAPEP.Grabar(False, True, True, True)
                     End If
                 Next
             End If
 
-        ElseIf Articulo.Current.Es_Articulo_Vendible_TPV Then
+        ElseIf Articulo.Article.Es_Articulo_Vendible_TPV Then
             'En Departamentos_Perfiles , DepartamentosAsociados_Perfiles
 
             Using oBotones As New ActionButtonsForm
@@ -227,8 +232,8 @@ Partial Public Class ArticleOfferEditForm
             otDP_P = New CapaDatos.DsPerfilesArticulos.Departamentos_PerfilesDataTable
             otDAP_P = New CapaDatos.DsPerfilesArticulos.DepartamentosAsociados_PerfilesDataTable
             ' Both tables are filtered on the article's sale department, not on the article code.
-            oCapa.Fill(otDP_P, "*", "Departamentos_Perfiles", "Cod_Departamento = " & Articulo.Current.Cod_Depto_Venta.ToString, "", False, True, "")
-            oCapa.Fill(otDAP_P, "*", "DepartamentosAsociados_Perfiles", "SubDepartamento = " & Articulo.Current.Cod_Depto_Venta.ToString, "", False, True, "")
+            oCapa.Fill(otDP_P, "*", "Departamentos_Perfiles", "Cod_Departamento = " & Articulo.Article.Cod_Depto_Venta.ToString, "", False, True, "")
+            oCapa.Fill(otDAP_P, "*", "DepartamentosAsociados_Perfiles", "SubDepartamento = " & Articulo.Article.Cod_Depto_Venta.ToString, "", False, True, "")
 
             If nMarcar = 2 Then
                 Using oCapaDatos As ProfileSelectionForm = New ProfileSelectionForm
@@ -237,7 +242,7 @@ Partial Public Class ArticleOfferEditForm
                     Dim listPerfiles() As Decimal
                     Dim Filtro As String = ""
 
-                    For Each drDP_P In otDP_P.Select("Cod_Departamento = " & Articulo.Current.Cod_Depto_Venta.ToString)
+                    For Each drDP_P In otDP_P.Select("Cod_Departamento = " & Articulo.Article.Cod_Depto_Venta.ToString)
                         If Filtro = "" Then
                             Filtro = "Codigo = " & drDP_P.Perfil.ToString
                         Else
@@ -245,7 +250,7 @@ Partial Public Class ArticleOfferEditForm
                         End If
                     Next
 
-                    For Each drDAP_P In otDAP_P.Select("SubDepartamento = " & Articulo.Current.Cod_Depto_Venta.ToString)
+                    For Each drDAP_P In otDAP_P.Select("SubDepartamento = " & Articulo.Article.Cod_Depto_Venta.ToString)
                         If Filtro = "" Then
                             Filtro = "Codigo = " & drDAP_P.Perfil.ToString
                         Else
@@ -265,13 +270,13 @@ Partial Public Class ArticleOfferEditForm
                             If rAPEP.Leer(listPerfiles(i).ToString) Then
                                 ' The department branch passes True as the second CopiarDatosArticulo
                                 ' argument; the Articulos_Perfil branch does not.
-                                rAPEP.CopiarDatosArticulo(Articulo.Current, True)
+                                rAPEP.CopiarDatosArticulo(Articulo.Article, True)
                                 rAPEP.Grabar(False, True, True, True)
                             End If
                         Next
                         For Each drDAP_P In otDAP_P.Select("Perfil = " & listPerfiles(i).ToString)
                             If rAPEP.Leer(listPerfiles(i).ToString) Then
-                                rAPEP.CopiarDatosArticulo(Articulo.Current, True)
+                                rAPEP.CopiarDatosArticulo(Articulo.Article, True)
                                 rAPEP.Grabar(False, True, True, True)
                             End If
                         Next
@@ -283,13 +288,13 @@ Partial Public Class ArticleOfferEditForm
                 ' twice.
                 For Each drDP_P In otDP_P.Select
                     If rAPEP.Leer(drDP_P.Perfil) Then
-                        rAPEP.CopiarDatosArticulo(Articulo.Current, True)
+                        rAPEP.CopiarDatosArticulo(Articulo.Article, True)
                         rAPEP.Grabar(False, True, True, True)
                     End If
                 Next
                 For Each drDAP_P In otDAP_P.Select
                     If rAPEP.Leer(drDAP_P.Perfil) Then
-                        rAPEP.CopiarDatosArticulo(Articulo.Current, True)
+                        rAPEP.CopiarDatosArticulo(Articulo.Article, True)
                         rAPEP.Grabar(False, True, True, True)
                     End If
                 Next
