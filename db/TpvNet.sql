@@ -7687,15 +7687,6 @@ CREATE TABLE [dbo].[StockInicial_Cabecera] (
 )
 GO
 
-CREATE TABLE [dbo].[StockLotes_Lineas] (
-    [Articulo] decimal(9, 0) NOT NULL,
-    [Lote] varchar(255) NOT NULL,
-    [Almacen] decimal(9, 0) NOT NULL,
-    [UdsStock] decimal(18, 4) NULL,
-    CONSTRAINT [PK_StockLotes_Lineas] PRIMARY KEY ([Articulo], [Lote], [Almacen])
-)
-GO
-
 CREATE TABLE [dbo].[StockInicial_Lineas] (
     [Almacen] decimal(6, 0) NOT NULL,
     [Linea] decimal(5, 0) NOT NULL,
