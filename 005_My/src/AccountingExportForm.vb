@@ -48,7 +48,6 @@ Partial Public Class AccountingExportForm
     Friend WithEvents _buttonNoFocusSecond As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _buttonNoFocusThird As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _buttonFifthClick As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _folderBrowser As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents _editorOptionFirst As CapaUtil.TellaNoEditorOption
     Friend WithEvents _buttonNoFocusFourth As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _editorOptionSecond As CapaUtil.TellaNoEditorOption

@@ -17,7 +17,6 @@ Partial Public Class BlockSettingsForm
     ''' single page. Anything moved onto it becomes visible across all the block settings tabs.
     ''' </summary>
     Friend WithEvents _sharedControlsTabPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
-    Friend WithEvents _tabPage3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _codeNumericEditor As CapaUtil.TellaNoEditorNumerico
     ''' <summary>
     ''' This is the only BindingSource declared on the form.
@@ -50,14 +49,11 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _numericEditor08 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _numericEditor09 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _startB2NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor10 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _checkEditor03 As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _separator2TextEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _fieldA2NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor11 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _checkEditor04 As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _blockLines2NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor12 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _lineB2NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _report2CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _textEditor04 As CapaUtil.TellaNoEditorTexto
@@ -65,23 +61,17 @@ Partial Public Class BlockSettingsForm
     ''' The tab page fields are not declared in numeric order (3 and 4 come before 1 and 2). Their
     ''' numbers say nothing about where the pages sit in the tab control.
     ''' </summary>
-    Friend WithEvents _tabPage1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _tabPage2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPage5 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPage6 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _textEditor05 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _checkEditor05 As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _numericEditor13 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _endA3NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor14 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _endB3NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _separators3CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _separator3TextEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _numericEditor15 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _fieldB3NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _records3CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _blockLines3NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor16 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _lineB3NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _report3CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _textEditor06 As CapaUtil.TellaNoEditorTexto
@@ -89,27 +79,18 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _position4CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _startA4NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _endA4NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor17 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor18 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor19 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor20 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _separators4CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _separator4TextEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _numericEditor21 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _fieldB4NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor22 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _checkEditor06 As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _blockLines4NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _lineA4NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor23 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _lineC4NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _report4CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _textEditor08 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _textEditor09 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _position5CheckEditor As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _numericEditor24 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _endA5NumericEditor As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _numericEditor25 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _endB5NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _separators5CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _separator5TextEditor As CapaUtil.TellaNoEditorTexto
@@ -137,11 +118,6 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _lineB6NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _report6CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _textEditor12 As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _groupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
     ''' <summary>
     ''' There are eighteen TellaNoBotonBuscador fields but only one OpenFileDialog, so any file picking
     ''' done through the dialog shares that single instance.
@@ -154,19 +130,11 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _action4OptionEditor As CapaUtil.TellaNoEditorOption
     Friend WithEvents _action5OptionEditor As CapaUtil.TellaNoEditorOption
     Friend WithEvents _action6OptionEditor As CapaUtil.TellaNoEditorOption
-    Friend WithEvents _groupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents _groupBox08 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox7 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton3 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _groupBox10 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton4 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _groupBox11 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton5 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _groupBox12 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox13 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox14 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox15 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton6 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _groupBox16 As System.Windows.Forms.GroupBox
     Friend WithEvents _groupBox17 As System.Windows.Forms.GroupBox
@@ -196,12 +164,7 @@ Partial Public Class BlockSettingsForm
     ''' </summary>
     Friend WithEvents _openFileDialog As System.Windows.Forms.OpenFileDialog
     Friend WithEvents _tabPage7 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _groupBox31 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton13 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _groupBox32 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox33 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox34 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox35 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton14 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _checkEditor07 As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _checkEditor08 As CapaUtil.TellaNoEditorCheck
@@ -314,18 +277,8 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _label80 As System.Windows.Forms.Label
     Friend WithEvents _label75 As System.Windows.Forms.Label
     Friend WithEvents _label14Extra As System.Windows.Forms.Label
-    Friend WithEvents _label77 As System.Windows.Forms.Label
-    Friend WithEvents _label78 As System.Windows.Forms.Label
-    Friend WithEvents _label71 As System.Windows.Forms.Label
-    Friend WithEvents _label72 As System.Windows.Forms.Label
-    Friend WithEvents _label73 As System.Windows.Forms.Label
-    Friend WithEvents _label74 As System.Windows.Forms.Label
     Friend WithEvents _label15Extra As System.Windows.Forms.Label
     Friend WithEvents _label16Extra As System.Windows.Forms.Label
-    Friend WithEvents _label68 As System.Windows.Forms.Label
-    Friend WithEvents _label69 As System.Windows.Forms.Label
-    Friend WithEvents _label70 As System.Windows.Forms.Label
-    Friend WithEvents _label81 As System.Windows.Forms.Label
     Friend WithEvents _label17Extra As System.Windows.Forms.Label
     Friend WithEvents _label18Extra As System.Windows.Forms.Label
     Friend WithEvents _label19Extra As System.Windows.Forms.Label
@@ -352,27 +305,22 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _endA7NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _startA7NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _textEditor13 As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _groupBox36 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton15 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _label32Extra As System.Windows.Forms.Label
     Friend WithEvents _label33Extra As System.Windows.Forms.Label
-    Friend WithEvents _groupBox37 As System.Windows.Forms.GroupBox
     Friend WithEvents _label34Extra As System.Windows.Forms.Label
     Friend WithEvents _label35Extra As System.Windows.Forms.Label
     Friend WithEvents _label36Extra As System.Windows.Forms.Label
     Friend WithEvents _label37Extra As System.Windows.Forms.Label
-    Friend WithEvents _groupBox38 As System.Windows.Forms.GroupBox
     Friend WithEvents _label38Extra As System.Windows.Forms.Label
     Friend WithEvents _label39Extra As System.Windows.Forms.Label
     Friend WithEvents _label40Extra As System.Windows.Forms.Label
     Friend WithEvents _label41Extra As System.Windows.Forms.Label
-    Friend WithEvents _groupBox39 As System.Windows.Forms.GroupBox
     Friend WithEvents _label42Extra As System.Windows.Forms.Label
     Friend WithEvents _label43Extra As System.Windows.Forms.Label
     Friend WithEvents _label44Extra As System.Windows.Forms.Label
     Friend WithEvents _label45Extra As System.Windows.Forms.Label
     Friend WithEvents _label46Extra As System.Windows.Forms.Label
-    Friend WithEvents _groupBox40 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton16 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _label47Extra As System.Windows.Forms.Label
     Friend WithEvents _optionEditor03 As CapaUtil.TellaNoEditorOption
@@ -393,14 +341,12 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _report8CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _report8FileTextEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _tabPage9 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _groupBox41 As System.Windows.Forms.GroupBox
     Friend WithEvents _report9CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _report9FileTextEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _optionEditor04 As CapaUtil.TellaNoEditorOption
     Friend WithEvents _label48Extra As System.Windows.Forms.Label
     Friend WithEvents _searchButton17 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _label49Extra As System.Windows.Forms.Label
-    Friend WithEvents _groupBox42 As System.Windows.Forms.GroupBox
     Friend WithEvents _lineB9NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _lineA9NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _blockLines9NumericEditor As CapaUtil.TellaNoEditorNumerico
@@ -409,7 +355,6 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _label51Extra As System.Windows.Forms.Label
     Friend WithEvents _label52Extra As System.Windows.Forms.Label
     Friend WithEvents _label53Extra As System.Windows.Forms.Label
-    Friend WithEvents _groupBox43 As System.Windows.Forms.GroupBox
     Friend WithEvents _fieldB9NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _fieldA9NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _separator9TextEditor As CapaUtil.TellaNoEditorTexto
@@ -418,7 +363,6 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _label55Extra As System.Windows.Forms.Label
     Friend WithEvents _label56Extra As System.Windows.Forms.Label
     Friend WithEvents _label57Extra As System.Windows.Forms.Label
-    Friend WithEvents _groupBox44 As System.Windows.Forms.GroupBox
     Friend WithEvents _position9CheckEditor As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _endB9NumericEditor As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _startB9NumericEditor As CapaUtil.TellaNoEditorNumerico
@@ -429,8 +373,6 @@ Partial Public Class BlockSettingsForm
     Friend WithEvents _label60Extra As System.Windows.Forms.Label
     Friend WithEvents _label61Extra As System.Windows.Forms.Label
     Friend WithEvents _label62Extra As System.Windows.Forms.Label
-    Friend WithEvents _groupBox45 As System.Windows.Forms.GroupBox
     Friend WithEvents _textEditor15 As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _searchButton18 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _label128 As System.Windows.Forms.Label
 End Class

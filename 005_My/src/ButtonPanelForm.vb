@@ -12,12 +12,10 @@ Partial Public Class ButtonPanelForm
     ''' field moves those handlers onto it and detaches them from the old one. Friend makes every
     ''' control here reachable from anywhere in the same assembly.
     ''' </summary>
-    Friend WithEvents _tabControl As Infragistics.Win.UltraWinTabControl.UltraTabControl
     Friend WithEvents _sharedControlsTabPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents _tabPageOne As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPageTwo As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _mainGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _textEditor As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents _optionSet As Infragistics.Win.UltraWinEditors.UltraOptionSet
     Friend WithEvents _ultraLabel As Infragistics.Win.Misc.UltraLabel
@@ -34,7 +32,6 @@ Partial Public Class ButtonPanelForm
     Friend WithEvents _groupBoxE As System.Windows.Forms.GroupBox
     Friend WithEvents _groupBoxF As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxA As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _groupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxB As System.Windows.Forms.CheckedListBox
     Friend WithEvents _checkedListBoxC As System.Windows.Forms.CheckedListBox
     Friend WithEvents _checkedListBoxD As System.Windows.Forms.CheckedListBox
@@ -42,21 +39,15 @@ Partial Public Class ButtonPanelForm
     Friend WithEvents _tabPageFour As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _groupBoxG As System.Windows.Forms.GroupBox
     Friend WithEvents _gridSecondary As CapaUtil.TellaNoGrid
-    Friend WithEvents _groupBox12 As System.Windows.Forms.GroupBox
     Friend WithEvents _textEditorTwo As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents _touchKeyboard As CapaUtil.zTecladoTactil
-    Friend WithEvents _label2 As System.Windows.Forms.Label
-    Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _folderBrowserDialog As System.Windows.Forms.FolderBrowserDialog
     Friend WithEvents _tabPageFive As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _groupBoxH As System.Windows.Forms.GroupBox
     Friend WithEvents _groupBoxI As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxE As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxF As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _groupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxG As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _groupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxH As System.Windows.Forms.CheckedListBox
     Friend WithEvents _groupBoxJ As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxI As System.Windows.Forms.CheckedListBox
@@ -64,11 +55,8 @@ Partial Public Class ButtonPanelForm
     Friend WithEvents _groupBoxK As System.Windows.Forms.GroupBox
     Friend WithEvents _groupBoxL As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxJ As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _groupBox13 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxK As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _groupBox14 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxL As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _groupBox15 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxM As System.Windows.Forms.CheckedListBox
     Friend WithEvents _groupBoxM As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxN As System.Windows.Forms.CheckedListBox
@@ -104,11 +92,8 @@ Partial Public Class ButtonPanelForm
     Friend WithEvents _checkedListBoxAb As System.Windows.Forms.CheckedListBox
     Friend WithEvents _groupBoxW As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxAc As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _groupBox31 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox32 As System.Windows.Forms.GroupBox
     Friend WithEvents _checkedListBoxAd As System.Windows.Forms.CheckedListBox
     Friend WithEvents _editorOptionF As CapaUtil.TellaNoEditorOption
-    Friend WithEvents _groupBox33 As System.Windows.Forms.GroupBox
     Friend WithEvents _gridThird As CapaUtil.TellaNoGrid
     Friend WithEvents _bindingSourceTwo As System.Windows.Forms.BindingSource
     Friend WithEvents _termLineDataSet As CapaDatos_Comunicaciones.DsTermLineControl

@@ -10,55 +10,30 @@ Partial Public Class CheckedItemsForm
     ''' WithEvents lets Handles clauses bind to these controls. Assigning a new instance to a field
     ''' moves its handlers to that instance and detaches them from the old one.
     ''' </summary>
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
-    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents _label2 As System.Windows.Forms.Label
-    Friend WithEvents _panel2 As System.Windows.Forms.Panel
-    Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents _clickButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _passWordEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _panel3 As System.Windows.Forms.Panel
-    Friend WithEvents _label4 As System.Windows.Forms.Label
-    Friend WithEvents _panel4 As System.Windows.Forms.Panel
-    Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _optionList1 As System.Windows.Forms.CheckedListBox
     Friend WithEvents _optionList2 As System.Windows.Forms.CheckedListBox
     Friend WithEvents _optionPanel2 As System.Windows.Forms.Panel
     Friend WithEvents _optionList3 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _optionPanel3 As System.Windows.Forms.Panel
     Friend WithEvents _optionList4 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _label7 As System.Windows.Forms.Label
     Friend WithEvents _optionPanel4 As System.Windows.Forms.Panel
     Friend WithEvents _optionList5 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _label6 As System.Windows.Forms.Label
     Friend WithEvents _optionPanel5 As System.Windows.Forms.Panel
     Friend WithEvents _optionList6 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _optionPanel6 As System.Windows.Forms.Panel
     Friend WithEvents _optionList7 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _label10 As System.Windows.Forms.Label
     Friend WithEvents _optionPanel7 As System.Windows.Forms.Panel
     Friend WithEvents _optionList8 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _label9 As System.Windows.Forms.Label
     Friend WithEvents _button1 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _button2 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _button3 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _button4 As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _blinkLabel1 As CapaUtil.TellaNoLabelParpadeo
-    Friend WithEvents _blinkLabel2 As CapaUtil.TellaNoLabelParpadeo
-    Friend WithEvents _blinkLabel3 As CapaUtil.TellaNoLabelParpadeo
-    Friend WithEvents _blinkLabel4 As CapaUtil.TellaNoLabelParpadeo
-    Friend WithEvents _blinkLabel5 As CapaUtil.TellaNoLabelParpadeo
     Friend WithEvents _optionPanel8 As System.Windows.Forms.Panel
     Friend WithEvents _optionList9 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _label12 As System.Windows.Forms.Label
     Friend WithEvents _button5 As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _flowPanel As System.Windows.Forms.FlowLayoutPanel
-    Friend WithEvents _panel7 As System.Windows.Forms.Panel
     Friend WithEvents _optionList10 As System.Windows.Forms.CheckedListBox
-    Friend WithEvents _label1 As System.Windows.Forms.Label
     Private _components As System.ComponentModel.IContainer
 
 #End Region

@@ -11,37 +11,9 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _tabPage2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPage3 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _tabPage4 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _descripcionLabel As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _terminalSearchButton As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents _label2 As System.Windows.Forms.Label
-    Friend WithEvents _label1 As System.Windows.Forms.Label
-    Friend WithEvents _label3 As System.Windows.Forms.Label
-    Friend WithEvents _searchButton1 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _searchButton2 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _searchButton3 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _searchButton4 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _searchButton5 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _searchButton6 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _searchButton7 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _searchButton8 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _searchButton9 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel1 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _associatedLabel2 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _associatedLabel3 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _associatedLabel4 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _associatedLabel5 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _associatedLabel6 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _associatedLabel7 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _associatedLabel8 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _associatedLabel9 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents _configDataSet As CapaDatos.DsConfigGalvonia
-    Friend WithEvents _configBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _clickButton1 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _associatedLabel10 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents _group1ProfileDepArtNumber As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _group1TemplateNumber As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _group1ActiveCheck As CapaUtil.TellaNoEditorCheck
@@ -49,51 +21,21 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _group1ReceiptBarcodePrinter As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _group1BarcodePrinter As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _group1BarcodeTicket As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _searchButton10 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel11 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton11 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel12 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton12 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel13 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton13 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel14 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group1AutoEditFastFood As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _group1AutoEditMenu As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _group1ApplyHappyHour As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _group1GuestRequest As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _groupBoxChange1 As System.Windows.Forms.GroupBox
     Friend WithEvents _group1ChangeRequest As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _groupBox7 As System.Windows.Forms.GroupBox
-    Friend WithEvents _associatedLabel15 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton14 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _group1Room1 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _group1Room4 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _associatedLabel16 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton15 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel17 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton16 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _group1Room3 As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _group1Room2 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _associatedLabel18 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton17 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _group1Room5 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _associatedLabel19 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton18 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _group1TableTicket As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _searchButton19 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel20 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group1TablePrinter As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _searchButton20 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel21 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group1ReceiptTablePrinter As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _groupBoxReceipt1 As System.Windows.Forms.GroupBox
-    Friend WithEvents _associatedLabel22 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton21 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel23 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton22 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel24 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _searchButton23 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _associatedLabel25 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _searchButton24 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel26 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _searchButton25 As CapaUtil.TellaNoBotonBuscador
@@ -129,7 +71,6 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _group2ReceiptTablePrinter As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _group2TablePrinter As CapaUtil.TellaNoEditorNumerico
     Friend WithEvents _group2Room5 As CapaUtil.TellaNoEditorNumerico
-    Friend WithEvents _groupBox12 As System.Windows.Forms.GroupBox
     Friend WithEvents _associatedLabel33 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _searchButton32 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel34 As CapaUtil.TellaNoLabelAsociado
@@ -149,7 +90,6 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _associatedLabel40 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _searchButton39 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel41 As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _groupBox15 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton40 As CapaUtil.TellaNoBotonBuscador
     Friend WithEvents _associatedLabel42 As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _searchButton41 As CapaUtil.TellaNoBotonBuscador
@@ -179,24 +119,12 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _group3BarcodeDesign As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group3TableDesign As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group3ReceiptTableDesign As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _clickButton2 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton3 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton4 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton5 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton6 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton7 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _group2ReceiptBarcodeDesign As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group2BarcodeDesign As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group2TableDesign As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _clickButton8 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton9 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _group2ReceiptTableDesign As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _clickButton10 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton11 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _group1ReceiptTableDesign As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group1TableDesign As CapaUtil.TellaNoLabelAsociado
-    Friend WithEvents _clickButton12 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton13 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _group1ReceiptBarcodeDesign As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _group1BarcodeDesign As CapaUtil.TellaNoLabelAsociado
     Friend WithEvents _serialNumberHandy5 As CapaUtil.TellaNoEditorNumerico
@@ -237,18 +165,6 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _maintenanceButton1 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _maintenanceButton2 As CapaUtil.TellaNoBotonMto
     Friend WithEvents _maintenanceButton3 As CapaUtil.TellaNoBotonMto
-    Friend WithEvents _textEditor1 As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _textEditor2 As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _textEditor3 As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _clickButton14 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton15 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton16 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton17 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton18 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton19 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton20 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton21 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _clickButton22 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _clickButton23 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _clickButton24 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _clickButton25 As CapaUtil.TellaNoBotonClick
@@ -269,7 +185,6 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _captionLabel12 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel13 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel14 As System.Windows.Forms.Label
-    Friend WithEvents _terminalLabel As System.Windows.Forms.Label
     Friend WithEvents _captionLabel15 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel16 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel17 As System.Windows.Forms.Label
@@ -277,37 +192,9 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _captionLabel19 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel20 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel21 As System.Windows.Forms.Label
-    Friend WithEvents _label6 As System.Windows.Forms.Label
-    Friend WithEvents _label5 As System.Windows.Forms.Label
-    Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel22 As System.Windows.Forms.Label
-    Friend WithEvents _label7 As System.Windows.Forms.Label
-    Friend WithEvents _label8 As System.Windows.Forms.Label
-    Friend WithEvents _label9 As System.Windows.Forms.Label
-    Friend WithEvents _label10 As System.Windows.Forms.Label
-    Friend WithEvents _label11 As System.Windows.Forms.Label
-    Friend WithEvents _label12 As System.Windows.Forms.Label
-    Friend WithEvents _label13 As System.Windows.Forms.Label
-    Friend WithEvents _label14 As System.Windows.Forms.Label
-    Friend WithEvents _label15 As System.Windows.Forms.Label
-    Friend WithEvents _label16 As System.Windows.Forms.Label
-    Friend WithEvents _label17 As System.Windows.Forms.Label
-    Friend WithEvents _label18 As System.Windows.Forms.Label
-    Friend WithEvents _label19 As System.Windows.Forms.Label
-    Friend WithEvents _label20 As System.Windows.Forms.Label
-    Friend WithEvents _label21 As System.Windows.Forms.Label
-    Friend WithEvents _label22 As System.Windows.Forms.Label
-    Friend WithEvents _label23 As System.Windows.Forms.Label
-    Friend WithEvents _label24 As System.Windows.Forms.Label
-    Friend WithEvents _label25 As System.Windows.Forms.Label
-    Friend WithEvents _label26 As System.Windows.Forms.Label
     Friend WithEvents _group1DescriptionLabel As System.Windows.Forms.Label
-    Friend WithEvents _label27 As System.Windows.Forms.Label
-    Friend WithEvents _label28 As System.Windows.Forms.Label
-    Friend WithEvents _groupBox5 As System.Windows.Forms.GroupBox
-    Friend WithEvents _groupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents _searchButton42 As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _groupBox9 As System.Windows.Forms.GroupBox
     Friend WithEvents _group1ViewCommandLevel As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _group2ViewCommandLevel As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _group3ViewCommandLevel As CapaUtil.TellaNoEditorCheck
@@ -317,8 +204,6 @@ Partial Class ConfigGalvoniaForm
     Friend WithEvents _group3NoEmployeeChangeByOperationCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _group1NoEmployeeChangeByOperationCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _group2NoEmployeeChangeByOperationCheck As CapaUtil.TellaNoEditorCheck
-    Friend WithEvents _groupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents _comboEditor As CapaUtil.TellaNoEditorCombo
     Friend WithEvents _comboBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _connectionTypeLabel As System.Windows.Forms.Label
     Friend WithEvents _group1RequiredGuestEntry As CapaUtil.TellaNoEditorCheck

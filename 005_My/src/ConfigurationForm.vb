@@ -35,14 +35,12 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _groupBoxFifteen As GroupBox
     Friend WithEvents _salonsClickButton3 As TellaNoBotonClick
     Friend WithEvents _salonsClickButton4 As TellaNoBotonClick
-    Friend WithEvents _searchButton As TellaNoBotonBuscador
     ''' <summary>
     ''' Each BindingSource keeps its own current position, filter and sort. Controls bound through
     ''' different BindingSources do not move together, even when they sit over the same data.
     ''' </summary>
     Friend WithEvents _mainBindingSource As BindingSource
     Friend WithEvents _secondBindingSource As BindingSource
-    Friend WithEvents _numericEditor As TellaNoEditorNumerico
     Friend WithEvents _townsClickButton1 As TellaNoBotonClick
     Friend WithEvents _townsClickButton2 As TellaNoBotonClick
     Friend WithEvents _townsClickButton3 As TellaNoBotonClick
@@ -55,7 +53,6 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _groupBoxSixteen As GroupBox
     Friend WithEvents _extraButton1 As TellaNoBotonClick
     Friend WithEvents _extraButton2 As TellaNoBotonClick
-    Friend WithEvents _dateEditor As TellaNoEditorFecha
     ''' <summary>
     ''' This is a plain Windows Forms CheckBox, not a TellaNoEditorCheck, as are the other _checkBox
     ''' fields. A TypeOf test against TellaNoEditorCheck is False for it, so a loop that filters on
@@ -199,9 +196,7 @@ Partial Public Class ConfigurationForm
     Friend WithEvents _actionButton29 As TellaNoBotonClick
     Friend WithEvents _articleGrid As TellaNoGrid
     Friend WithEvents _articleBindingSource As BindingSource
-    Friend WithEvents _seriesDataSet As CapaDatos.DsSeries
     Friend WithEvents _secondGrid As TellaNoGrid
-    Friend WithEvents _termLineDataSet As CapaDatos_Comunicaciones.DsTermLineControl
     Friend WithEvents _thirdBindingSource As BindingSource
     Friend WithEvents _itemCheck55 As TellaNoEditorCheck
     Friend WithEvents _itemCheck56 As TellaNoEditorCheck

@@ -16,7 +16,6 @@ Partial Public Class DocumentsQueryForm
     ''' anything added here shows on all pages.
     ''' </summary>
     Friend WithEvents _primarySharedPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
-    Friend WithEvents _secondaryTabControl As Infragistics.Win.UltraWinTabControl.UltraTabControl
     Friend WithEvents _secondarySharedPage As Infragistics.Win.UltraWinTabControl.UltraTabSharedControlsPage
     Friend WithEvents _pageControl1 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _pageControl2 As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
@@ -25,15 +24,6 @@ Partial Public Class DocumentsQueryForm
     ''' Each document kind follows the same chain of grid, BindingSource and typed data set, so the
     ''' three chains should be changed together.
     ''' </summary>
-    Friend WithEvents _ordersGrid As CapaUtil.TellaNoGrid
-    Friend WithEvents _ordersBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _ordersDataSet As CapaDatos_Gestion.DsPedidosGestion
-    Friend WithEvents _deliveryNotesGrid As CapaUtil.TellaNoGrid
-    Friend WithEvents _deliveryNotesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _deliveryNotesDataSet As CapaDatos_Gestion.DsAlbaranesGestion
-    Friend WithEvents _invoicesGrid As CapaUtil.TellaNoGrid
-    Friend WithEvents _invoicesBindingSource As System.Windows.Forms.BindingSource
-    Friend WithEvents _invoicesDataSet As CapaDatos_Gestion.DsFacturasGestion
     Friend WithEvents _firstNoFocusButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _secondNoFocusButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _thirdNoFocusButton As CapaUtil.TellaNoBotonSinFoco
@@ -47,24 +37,13 @@ Partial Public Class DocumentsQueryForm
     Friend WithEvents _seventhClickButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _eighthClickButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _ninthClickButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _labelFormat1 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _startDateLabelFormat As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _searchTextEditor1 As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents _searchTextEditor2 As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents _searchTextEditor3 As Infragistics.Win.UltraWinEditors.UltraTextEditor
     Friend WithEvents _tenthClickButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _labelFormat2 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label7 As System.Windows.Forms.Label
     Friend WithEvents _eleventhClickButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _labelFormat3 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label2 As System.Windows.Forms.Label
     Friend WithEvents _twelfthClickButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _labelFormat4 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label6 As System.Windows.Forms.Label
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
-    Friend WithEvents _focusHelper As CapaUtil.zClsFoco
     ''' <summary>
     ''' Not designer state: as an Integer field it starts at 0 until assigned, so code reading it
     ''' before any tab change sees the first index.

@@ -11,7 +11,6 @@ Partial Public Class PrepaidCardSettingsForm
     Friend WithEvents _secondGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents _primaryPanel As System.Windows.Forms.Panel
     Friend WithEvents _terminalSearchButton As CapaUtil.TellaNoBotonBuscador
-    Friend WithEvents _terminalLabel As System.Windows.Forms.Label
     Friend WithEvents _priceTypeLabel As System.Windows.Forms.Label
     Friend WithEvents _headerLabel As System.Windows.Forms.Label
     Friend WithEvents _terminalNumericEditor As CapaUtil.TellaNoEditorNumerico
@@ -123,8 +122,6 @@ Partial Public Class PrepaidCardSettingsForm
     Friend WithEvents _twentyTwoLabel As System.Windows.Forms.Label
     Friend WithEvents _mainButtonColorEditor As CapaUtil.TellaNoEditorColor
     Friend WithEvents _twentyOneLabel As System.Windows.Forms.Label
-    Friend WithEvents _packsTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents _packsGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents _twentyFiveLabel As System.Windows.Forms.Label
     Friend WithEvents _packsPressedColorEditor As CapaUtil.TellaNoEditorColor
     Friend WithEvents _twentySixLabel As System.Windows.Forms.Label
@@ -143,7 +140,6 @@ Partial Public Class PrepaidCardSettingsForm
     Friend WithEvents _totalPackBackColorEditor As CapaUtil.TellaNoEditorColor
     Friend WithEvents _thirtyOneLabel As System.Windows.Forms.Label
     Friend WithEvents _mainButtonBorderColorEditor As CapaUtil.TellaNoEditorColor
-    Friend WithEvents _articlesTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
     Friend WithEvents _articlesSubtitleLabel As System.Windows.Forms.Label
     Friend WithEvents _articlesSubtitleColorEditor As CapaUtil.TellaNoEditorColor
     Friend WithEvents _articlesWithBorderCheck As CapaUtil.TellaNoEditorCheck
@@ -222,7 +218,6 @@ Partial Public Class PrepaidCardSettingsForm
     Friend WithEvents _totalVendingLabel As CapaUtil.LabelTotalVending
     Friend WithEvents _orderTextImageButtonOne As CapaUtil.BotonTextoImagen
     Friend WithEvents _orderTextImageButtonTwo As CapaUtil.BotonTextoImagen
-    Friend WithEvents _packsGrid As Infragistics.Win.UltraWinGrid.UltraGrid
     Friend WithEvents _panelTotalPackExample As System.Windows.Forms.Panel
     Friend WithEvents _totalVendingLabelTwo As CapaUtil.LabelTotalVending
     Friend WithEvents _packTotalPanel As System.Windows.Forms.Panel
@@ -334,9 +329,6 @@ Partial Public Class PrepaidCardSettingsForm
     Friend WithEvents _previousDepartmentImagePathEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _scrollPacksUpImagePathEditor As CapaUtil.TellaNoEditorTexto
     Friend WithEvents _scrollPacksDownImagePathEditor As CapaUtil.TellaNoEditorTexto
-    Friend WithEvents _imageSubtitleButtonOne As CapaUtil.BotonImagenYSubtitulo
-    Friend WithEvents _imageSubtitleButtonTwo As CapaUtil.BotonImagenYSubtitulo
-    Friend WithEvents _imageSubtitleButtonThree As CapaUtil.BotonImagenYSubtitulo
     Friend WithEvents _mode1NumericEntryCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _mode2NumericEntryCheck As CapaUtil.TellaNoEditorCheck
     Friend WithEvents _mode1AskReferenceLabel As System.Windows.Forms.Label

@@ -16,21 +16,13 @@ Partial Public Class ComandaForm
     ''' Nothing detaches them.
     ''' </summary>
     Friend WithEvents _topPanel As System.Windows.Forms.Panel
-    Friend WithEvents _titleLabel As System.Windows.Forms.Label
-    Friend WithEvents _footerPanel As System.Windows.Forms.Panel
     Friend WithEvents _acceptButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _cancelButton As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _calculator As CapaUtil.zCalculadora
-    Friend WithEvents _totalLabel As System.Windows.Forms.Label
-    Friend WithEvents _subtotalLabel As System.Windows.Forms.Label
     Friend WithEvents _discountLabel As System.Windows.Forms.Label
-    Friend WithEvents _quantityLabel As System.Windows.Forms.Label
     Friend WithEvents _priceLabel As System.Windows.Forms.Label
     Friend WithEvents _supplementsPanel As System.Windows.Forms.Panel
     Friend WithEvents _addSupplementButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _removeSupplementButton As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _confirmButton As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _clearButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _keypadButton1 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _keypadButton2 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _keypadButton3 As CapaUtil.TellaNoBotonSinFoco
@@ -47,16 +39,12 @@ Partial Public Class ComandaForm
     Friend WithEvents _searchLabel As System.Windows.Forms.Label
     Friend WithEvents _detailPanel As System.Windows.Forms.Panel
     Friend WithEvents _detailLabel As System.Windows.Forms.Label
-    Friend WithEvents _summaryPanel As System.Windows.Forms.Panel
     Friend WithEvents _summaryLabel As System.Windows.Forms.Label
     Friend WithEvents _productPanel As System.Windows.Forms.Panel
-    Friend WithEvents _productLabel As System.Windows.Forms.Label
     Friend WithEvents _sizePanel As System.Windows.Forms.Panel
     Friend WithEvents _sizeLabel As System.Windows.Forms.Label
     Friend WithEvents _extrasPanel As System.Windows.Forms.Panel
     Friend WithEvents _extrasLabel As System.Windows.Forms.Label
-    Friend WithEvents _notesPanel As System.Windows.Forms.Panel
-    Friend WithEvents _notesLabel As System.Windows.Forms.Label
     Friend WithEvents _tablePanel As System.Windows.Forms.Panel
     Friend WithEvents _tableLabel As System.Windows.Forms.Label
     Friend WithEvents _waiterPanel As System.Windows.Forms.Panel
@@ -75,11 +63,9 @@ Partial Public Class ComandaForm
     Friend WithEvents _footerLabel As System.Windows.Forms.Label
     Friend WithEvents _itemsFlowPanel As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents _itemNameFormat As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _itemPriceLabel As System.Windows.Forms.Label
     Friend WithEvents _itemQuantityFormat As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _itemTotalLabel As System.Windows.Forms.Label
     Friend WithEvents _itemDiscountFormat As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _itemsPanel As System.Windows.Forms.Panel
     Friend WithEvents _backButton As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _keypadPanel As System.Windows.Forms.Panel
     Friend WithEvents _keypadLabel As System.Windows.Forms.Label

@@ -12,15 +12,11 @@ Partial Public Class DocumentCalculatorForm
     ''' </summary>
     Friend WithEvents _mainPanel As System.Windows.Forms.Panel
     Friend WithEvents _acceptButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _cancelButton As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _clearButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelFormat1 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label2 As System.Windows.Forms.Label
     Friend WithEvents _searchButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelFormat2 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label6 As System.Windows.Forms.Label
     Friend WithEvents _enabledCheckBox As System.Windows.Forms.CheckBox
     Friend WithEvents _newButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelFormat3 As CapaUtil.TellaNoLabelFormat
@@ -29,7 +25,6 @@ Partial Public Class DocumentCalculatorForm
     Friend WithEvents _statusLabel As System.Windows.Forms.Label
     Friend WithEvents _saveButton As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelFormat4 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _unfocusedButton1 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _unfocusedButton2 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _calculator As CapaUtil.zCalculadora

@@ -12,11 +12,6 @@ Partial Public Class DocumentPieForm
     ''' procedures from the old instance and attaches them to the new one.
     ''' </summary>
     Friend WithEvents _primaryBindingSource As BindingSource
-    Friend WithEvents _detailBindingSource As BindingSource
-    Friend WithEvents _documentsDataSet As DsDocumentos
-    Friend WithEvents _topPanel As Panel
-    Friend WithEvents _middlePanel As Panel
-    Friend WithEvents _bottomPanel As Panel
     Friend WithEvents _noFocusButton1 As TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton2 As TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton3 As TellaNoBotonSinFoco
@@ -39,7 +34,6 @@ Partial Public Class DocumentPieForm
     Friend WithEvents _labelFormat4 As TellaNoLabelFormat
     Friend WithEvents _labelFormat5 As TellaNoLabelFormat
     Friend WithEvents _labelFormat6 As TellaNoLabelFormat
-    Friend WithEvents _buttonFlowPanel As FlowLayoutPanel
     Friend WithEvents _noFocusButton10 As TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton11 As TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton12 As TellaNoBotonSinFoco

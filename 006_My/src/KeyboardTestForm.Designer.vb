@@ -69,11 +69,6 @@ Partial Class KeyboardTestForm
     Friend WithEvents _keyButton48 As CapaUtil.zLaTecla
     Friend WithEvents _keyButton49 As CapaUtil.zLaTecla
     Friend WithEvents _keyButton50 As CapaUtil.zLaTecla
-    Friend WithEvents _actionButton1 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _actionButton2 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _actionButton3 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _actionButton4 As CapaUtil.TellaNoBotonClick
-    Friend WithEvents _actionButton5 As CapaUtil.TellaNoBotonClick
     Friend WithEvents _labelStatus As System.Windows.Forms.Label
     Friend WithEvents _editorCheck As CapaUtil.TellaNoEditorCheck
 End Class

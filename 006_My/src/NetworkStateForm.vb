@@ -13,7 +13,6 @@ Partial Public Class NetworkStateForm
     ''' WithEvents lets handlers bind to these controls through Handles clauses. Replacing a control
     ''' at run time through its field rewires those handlers to the new object.
     ''' </summary>
-    Friend WithEvents _mainPanel As System.Windows.Forms.Panel
     Friend WithEvents _pluContainer As CapaUtil.zContenedorPLUs
 
     Friend WithEvents _calculator As CapaUtil.zCalculadora
@@ -28,19 +27,13 @@ Partial Public Class NetworkStateForm
     Private _components As System.ComponentModel.IContainer
     Friend WithEvents _comandaBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents _comandasDataSet As CapaDatos.DsComandas
-    Friend WithEvents _refreshTimer As System.Windows.Forms.Timer
-    Friend WithEvents _totalsPanel As System.Windows.Forms.Panel
-    Friend WithEvents _totalsLabel As System.Windows.Forms.Label
     Friend WithEvents _ticketPanel As System.Windows.Forms.Panel
     Friend WithEvents _ticketLabel As System.Windows.Forms.Label
     Friend WithEvents _clockPanel As System.Windows.Forms.Panel
-    Friend WithEvents _clockLabel As System.Windows.Forms.Label
 
     Friend WithEvents _dateLabel As System.Windows.Forms.Label
     Friend WithEvents _lineTotalPanel As System.Windows.Forms.Panel
     Friend WithEvents _lineTotalLabel As System.Windows.Forms.Label
-    Friend WithEvents _discountPanel As System.Windows.Forms.Panel
-    Friend WithEvents _discountLabel As System.Windows.Forms.Label
     Friend WithEvents _infoLabels As CapaUtil.zLabelsInfoTPV
     Friend WithEvents _blinkingLabelA As CapaUtil.TellaNoLabelParpadeo
     Friend WithEvents _blinkingLabelB As CapaUtil.TellaNoLabelParpadeo
@@ -67,7 +60,6 @@ Partial Public Class NetworkStateForm
     Friend WithEvents _formattedLabelB As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _formattedLabelC As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _formattedLabelD As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _summaryPanel As System.Windows.Forms.Panel
     Friend WithEvents _formattedLabelE As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _changePanel As System.Windows.Forms.Panel
     Friend WithEvents _formattedLabelF As CapaUtil.TellaNoLabelFormat
@@ -76,7 +68,6 @@ Partial Public Class NetworkStateForm
     Friend WithEvents _noticeBanner As CapaUtil.zAvisoTpv
     Friend WithEvents _documentTotal As CapaUtil.zTotalDocumentoTpv
     Friend WithEvents _messageBar As CapaUtil.TpvMessage
-    Friend WithEvents _keyEnter As CapaUtil.zLaTecla
     Friend WithEvents _bottomPanel As System.Windows.Forms.Panel
     Friend WithEvents _blinkingStatusLabel As CapaUtil.TellaNoLabelParpadeo
     Friend WithEvents _statusLabel As System.Windows.Forms.Label
@@ -90,7 +81,6 @@ Partial Public Class NetworkStateForm
     Friend WithEvents _formattedOperatorLabel As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _leftPanel As System.Windows.Forms.Panel
     Friend WithEvents _rightPanel As System.Windows.Forms.Panel
-    Friend WithEvents _footerPanel As System.Windows.Forms.Panel
     Friend WithEvents _keyDelete As CapaUtil.zLaTecla
     Friend WithEvents _shortcutFlowPanel As System.Windows.Forms.FlowLayoutPanel
     Friend WithEvents _shortcutLabel As System.Windows.Forms.Label

@@ -41,8 +41,6 @@ Partial Public Class OrderEntryForm2
     ''' one. Setting a field to Nothing detaches the handlers instead. Being Friend, each field can
     ''' also be reached from any code in the same assembly, not only from this form.
     ''' </summary>
-    Friend WithEvents _sectionPanel01 As System.Windows.Forms.Panel
-    Friend WithEvents _sectionPanel02 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel01 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat01 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel03 As System.Windows.Forms.Panel
@@ -51,14 +49,12 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _sectionPanel04 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel03 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat03 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _sectionPanel05 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel04 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat04 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _noFocusButton01 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton02 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _sectionPanel06 As System.Windows.Forms.Panel
     Friend WithEvents _sectionPanel07 As System.Windows.Forms.Panel
-    Friend WithEvents _sectionPanel08 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel05 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat05 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel09 As System.Windows.Forms.Panel
@@ -67,7 +63,6 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _sectionPanel10 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel07 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat07 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _sectionPanel11 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel08 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat08 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _noFocusButton03 As CapaUtil.TellaNoBotonSinFoco
@@ -85,17 +80,12 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _noFocusButton11 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton12 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _sectionPanel15 As System.Windows.Forms.Panel
-    Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel10 As System.Windows.Forms.Label
-    Friend WithEvents _label2 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel11 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel12 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel13 As System.Windows.Forms.Label
-    Friend WithEvents _sectionPanel16 As System.Windows.Forms.Panel
-    Friend WithEvents _sectionPanel17 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel14 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat09 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _sectionPanel18 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel15 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat10 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel19 As System.Windows.Forms.Panel
@@ -106,14 +96,12 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _labelFormat12 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _noFocusButton13 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton14 As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _sectionPanel21 As System.Windows.Forms.Panel
     Friend WithEvents _sectionPanel22 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel18 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat13 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel23 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel19 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat14 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _sectionPanel24 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel20 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat15 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel25 As System.Windows.Forms.Panel
@@ -122,7 +110,6 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _noFocusButton15 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton16 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _sectionPanel26 As System.Windows.Forms.Panel
-    Friend WithEvents _sectionPanel27 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel22 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat17 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel28 As System.Windows.Forms.Panel
@@ -140,7 +127,6 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _sectionPanel32 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel26 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat21 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _sectionPanel33 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel27 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat22 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel34 As System.Windows.Forms.Panel
@@ -151,14 +137,12 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _labelFormat24 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _noFocusButton19 As CapaUtil.TellaNoBotonSinFoco
     Friend WithEvents _noFocusButton20 As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _sectionPanel36 As System.Windows.Forms.Panel
     Friend WithEvents _sectionPanel37 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel30 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat25 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel38 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel31 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat26 As CapaUtil.TellaNoLabelFormat
-    Friend WithEvents _sectionPanel39 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel32 As System.Windows.Forms.Label
     Friend WithEvents _labelFormat27 As CapaUtil.TellaNoLabelFormat
     Friend WithEvents _sectionPanel40 As System.Windows.Forms.Panel
@@ -175,7 +159,6 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _captionLabel34 As System.Windows.Forms.Label
     Friend WithEvents _sectionPanel43 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel35 As System.Windows.Forms.Label
-    Friend WithEvents _sectionPanel44 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel36 As System.Windows.Forms.Label
     Friend WithEvents _sectionPanel45 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel37 As System.Windows.Forms.Label
@@ -185,18 +168,14 @@ Partial Public Class OrderEntryForm2
     Friend WithEvents _captionLabel39 As System.Windows.Forms.Label
     Friend WithEvents _sectionPanel48 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel40 As System.Windows.Forms.Label
-    Friend WithEvents _sectionPanel49 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel41 As System.Windows.Forms.Label
-    Friend WithEvents _sectionPanel50 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel42 As System.Windows.Forms.Label
     Friend WithEvents _sectionPanel51 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel43 As System.Windows.Forms.Label
     Friend WithEvents _sectionPanel52 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel44 As System.Windows.Forms.Label
-    Friend WithEvents _sectionPanel53 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel45 As System.Windows.Forms.Label
     Friend WithEvents _noFocusButton24 As CapaUtil.TellaNoBotonSinFoco
-    Friend WithEvents _label4 As System.Windows.Forms.Label
 
     ''' <summary>
     ''' Each of these Boolean flags starts False and changes only when code sets it.

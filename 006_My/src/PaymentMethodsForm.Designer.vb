@@ -275,7 +275,7 @@ Partial Class PaymentMethodsForm
         Me.CancelPaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelPaymentButton.CausesValidation = False
         Me.CancelPaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelPaymentButton.Image = My.Resources.Resources.Image22
+        Me.CancelPaymentButton.Image = My.Resources.Resources.remove_logo
         Me.CancelPaymentButton.Location = New System.Drawing.Point(281, 5)
         Me.CancelPaymentButton.Name = "BtnAnularPago"
         Me.CancelPaymentButton.Size = New System.Drawing.Size(34, 27)
@@ -763,7 +763,7 @@ Partial Class PaymentMethodsForm
         Me.VatRefundClearButton.BackColor = System.Drawing.Color.Transparent
         Me.VatRefundClearButton.CausesValidation = False
         Me.VatRefundClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VatRefundClearButton.Image = My.Resources.Resources.Image22
+        Me.VatRefundClearButton.Image = My.Resources.Resources.remove_logo
         Me.VatRefundClearButton.Location = New System.Drawing.Point(273, 10)
         Me.VatRefundClearButton.Name = "BtnDevoluIVABorrar"
         Me.VatRefundClearButton.Size = New System.Drawing.Size(34, 20)
@@ -880,7 +880,7 @@ Partial Class PaymentMethodsForm
         Me.NoMoreTicketsClearButton.BackColor = System.Drawing.Color.Transparent
         Me.NoMoreTicketsClearButton.CausesValidation = False
         Me.NoMoreTicketsClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoMoreTicketsClearButton.Image = My.Resources.Resources.Image22
+        Me.NoMoreTicketsClearButton.Image = My.Resources.Resources.remove_logo
         Me.NoMoreTicketsClearButton.Location = New System.Drawing.Point(273, 10)
         Me.NoMoreTicketsClearButton.Name = "BtnNoMasTicketsBorrar"
         Me.NoMoreTicketsClearButton.Size = New System.Drawing.Size(34, 20)
@@ -1043,7 +1043,7 @@ Partial Class PaymentMethodsForm
         Me.ReceiptButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReceiptButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReceiptButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
-        Me.ReceiptButton.Image = My.Resources.Resources.Image20
+        Me.ReceiptButton.Image = My.Resources.Resources.btn_orange
         Me.ReceiptButton.Location = New System.Drawing.Point(201, 99)
         Me.ReceiptButton.Name = "BtnRecever"
         Me.ReceiptButton.PressedAppearance = Appearance58
@@ -1062,7 +1062,7 @@ Partial Class PaymentMethodsForm
         Me.SendEmailButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SendEmailButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SendEmailButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
-        Me.SendEmailButton.Image = My.Resources.Resources.Image14
+        Me.SendEmailButton.Image = My.Resources.Resources.flag_jp_small
         Me.SendEmailButton.Location = New System.Drawing.Point(29, 99)
         Me.SendEmailButton.Name = "BtnEnviarEmail"
         Me.SendEmailButton.PressedAppearance = Appearance59
@@ -1081,7 +1081,7 @@ Partial Class PaymentMethodsForm
         Me.IReceiverButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.IReceiverButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.IReceiverButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
-        Me.IReceiverButton.Image = My.Resources.Resources.Image16
+        Me.IReceiverButton.Image = My.Resources.Resources.flag_rusia_small
         Me.IReceiverButton.Location = New System.Drawing.Point(373, 99)
         Me.IReceiverButton.Name = "BtniRecever"
         Me.IReceiverButton.PressedAppearance = Appearance60
@@ -1128,7 +1128,7 @@ Partial Class PaymentMethodsForm
         Me.LoyaltyClearButton.BackColor = System.Drawing.Color.Transparent
         Me.LoyaltyClearButton.CausesValidation = False
         Me.LoyaltyClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.LoyaltyClearButton.Image = My.Resources.Resources.Image22
+        Me.LoyaltyClearButton.Image = My.Resources.Resources.remove_logo
         Me.LoyaltyClearButton.Location = New System.Drawing.Point(273, 10)
         Me.LoyaltyClearButton.Name = "BtnLoyaltyBorrar"
         Me.LoyaltyClearButton.Size = New System.Drawing.Size(34, 20)

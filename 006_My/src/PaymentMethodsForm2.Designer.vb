@@ -601,7 +601,7 @@ Partial Class PaymentMethodsForm2
         Me.VatRefundClearButton.BackColor = System.Drawing.Color.Transparent
         Me.VatRefundClearButton.CausesValidation = False
         Me.VatRefundClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.VatRefundClearButton.Image = My.Resources.Resources.Image22
+        Me.VatRefundClearButton.Image = My.Resources.Resources.remove_logo
         Me.VatRefundClearButton.Location = New System.Drawing.Point(266, 10)
         Me.VatRefundClearButton.Name = "BtnDevoluIVABorrar"
         Me.VatRefundClearButton.Size = New System.Drawing.Size(34, 20)
@@ -718,7 +718,7 @@ Partial Class PaymentMethodsForm2
         Me.NoMoreTicketsClearButton.BackColor = System.Drawing.Color.Transparent
         Me.NoMoreTicketsClearButton.CausesValidation = False
         Me.NoMoreTicketsClearButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NoMoreTicketsClearButton.Image = My.Resources.Resources.Image22
+        Me.NoMoreTicketsClearButton.Image = My.Resources.Resources.remove_logo
         Me.NoMoreTicketsClearButton.Location = New System.Drawing.Point(266, 10)
         Me.NoMoreTicketsClearButton.Name = "BtnNoMasTicketsBorrar"
         Me.NoMoreTicketsClearButton.Size = New System.Drawing.Size(34, 20)
@@ -881,7 +881,7 @@ Partial Class PaymentMethodsForm2
         Me.ReceiveButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReceiveButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReceiveButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
-        Me.ReceiveButton.Image = My.Resources.Resources.Image20
+        Me.ReceiveButton.Image = My.Resources.Resources.btn_orange
         Me.ReceiveButton.Location = New System.Drawing.Point(201, 99)
         Me.ReceiveButton.Name = "BtnRecever"
         Me.ReceiveButton.PressedAppearance = Appearance26
@@ -900,7 +900,7 @@ Partial Class PaymentMethodsForm2
         Me.SendEmailButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.SendEmailButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.SendEmailButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
-        Me.SendEmailButton.Image = My.Resources.Resources.Image14
+        Me.SendEmailButton.Image = My.Resources.Resources.flag_jp_small
         Me.SendEmailButton.Location = New System.Drawing.Point(29, 99)
         Me.SendEmailButton.Name = "BtnEnviarEmail"
         Me.SendEmailButton.PressedAppearance = Appearance27
@@ -919,7 +919,7 @@ Partial Class PaymentMethodsForm2
         Me.ReceiveIrButton.DialogResult = System.Windows.Forms.DialogResult.None
         Me.ReceiveIrButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReceiveIrButton.Icono = CapaRecursos.BotonNaranja.IconoBoton.Ninguno
-        Me.ReceiveIrButton.Image = My.Resources.Resources.Image16
+        Me.ReceiveIrButton.Image = My.Resources.Resources.flag_rusia_small
         Me.ReceiveIrButton.Location = New System.Drawing.Point(373, 99)
         Me.ReceiveIrButton.Name = "BtniRecever"
         Me.ReceiveIrButton.PressedAppearance = Appearance28

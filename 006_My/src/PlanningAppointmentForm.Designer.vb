@@ -342,7 +342,7 @@ Partial Class PlanningAppointmentForm
 		'
 		Me.AppointmentTitleButton.AutoSize = false
 		Me.AppointmentTitleButton.ForeColor = System.Drawing.Color.FromArgb(CType(CType(255,Byte),Integer), CType(CType(130,Byte),Integer), CType(CType(0,Byte),Integer))
-		Me.AppointmentTitleButton.Image = My.Resources.Resources.Image19
+		Me.AppointmentTitleButton.Image = My.Resources.Resources.back_executive_img
 		Me.AppointmentTitleButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
 		Me.AppointmentTitleButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
 		Me.AppointmentTitleButton.ImageTransparentColor = System.Drawing.Color.Magenta

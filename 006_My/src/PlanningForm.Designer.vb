@@ -495,7 +495,7 @@ Partial Class PlanningForm
         Me.DescriptionButton.AutoSize = False
         Me.DescriptionButton.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.DescriptionButton.ForeColor = System.Drawing.Color.Black
-        Me.DescriptionButton.Image = My.Resources.Resources.Image17
+        Me.DescriptionButton.Image = My.Resources.Resources.flag_ch_small
         Me.DescriptionButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DescriptionButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.DescriptionButton.ImageTransparentColor = System.Drawing.Color.Magenta
@@ -507,7 +507,7 @@ Partial Class PlanningForm
         '
         Me.DateButton.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.DateButton.ForeColor = System.Drawing.Color.Black
-        Me.DateButton.Image = My.Resources.Resources.Image18
+        Me.DateButton.Image = My.Resources.Resources.flag_us_small
         Me.DateButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
         Me.DateButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.DateButton.ImageTransparentColor = System.Drawing.Color.Magenta

@@ -100,7 +100,7 @@ Partial Class ReportListForm
     Me.ClearSearchTextButton.BackColor = System.Drawing.Color.Transparent
     Me.ClearSearchTextButton.CausesValidation = False
     Me.ClearSearchTextButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.ClearSearchTextButton.Image = My.Resources.Resources.Image21
+    Me.ClearSearchTextButton.Image = My.Resources.Resources.btn_blue
     Me.ClearSearchTextButton.Location = New System.Drawing.Point(420, 111)
     Me.ClearSearchTextButton.Name = "BotonLimpiarTextoBusqueda"
     Me.ClearSearchTextButton.Size = New System.Drawing.Size(46, 23)
@@ -114,7 +114,7 @@ Partial Class ReportListForm
     Me.ToggleKeyboardButton.BackColor = System.Drawing.Color.Transparent
     Me.ToggleKeyboardButton.CausesValidation = False
     Me.ToggleKeyboardButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.ToggleKeyboardButton.Image = My.Resources.Resources.Image05
+    Me.ToggleKeyboardButton.Image = My.Resources.Resources.Menos
     Me.ToggleKeyboardButton.Location = New System.Drawing.Point(472, 111)
     Me.ToggleKeyboardButton.Name = "BotonAbrirCerrarTeclado"
     Me.ToggleKeyboardButton.Size = New System.Drawing.Size(46, 23)
@@ -128,7 +128,7 @@ Partial Class ReportListForm
     Me.DeleteProfileButton.BackColor = System.Drawing.Color.Transparent
     Me.DeleteProfileButton.CausesValidation = False
     Me.DeleteProfileButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.DeleteProfileButton.Image = My.Resources.Resources.Image21
+    Me.DeleteProfileButton.Image = My.Resources.Resources.btn_blue
     Me.DeleteProfileButton.Location = New System.Drawing.Point(420, 144)
     Me.DeleteProfileButton.Name = "BorrarPerfil"
     Me.DeleteProfileButton.Size = New System.Drawing.Size(46, 23)
@@ -153,7 +153,7 @@ Partial Class ReportListForm
     Me.ProfileSearchButton.BackColor = System.Drawing.Color.Transparent
     Me.ProfileSearchButton.CausesValidation = False
     Me.ProfileSearchButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-    Me.ProfileSearchButton.Image = My.Resources.Resources.Image02
+    Me.ProfileSearchButton.Image = My.Resources.Resources.CUP_2
     Me.ProfileSearchButton.Location = New System.Drawing.Point(472, 143)
     Me.ProfileSearchButton.Name = "TellaNoBotonClick1"
     Me.ProfileSearchButton.Size = New System.Drawing.Size(46, 25)

@@ -947,7 +947,7 @@ Partial Class ReservasConsultaForm
         '
         'ListadoReservasButton
         '
-        Me.ListadoReservasButton.Image = My.Resources.Resources.Image11
+        Me.ListadoReservasButton.Image = My.Resources.Resources.flag_gb_small
         Me.ListadoReservasButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.ListadoReservasButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ListadoReservasButton.Name = "ToolStripButtonListadoReservas"
@@ -956,7 +956,7 @@ Partial Class ReservasConsultaForm
         '
         'ProductosReservadosButton
         '
-        Me.ProductosReservadosButton.Image = My.Resources.Resources.Image12
+        Me.ProductosReservadosButton.Image = My.Resources.Resources.flag_fr_small
         Me.ProductosReservadosButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.ProductosReservadosButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.ProductosReservadosButton.Name = "ToolStripButtonProductosReservados"
@@ -976,7 +976,7 @@ Partial Class ReservasConsultaForm
         '
         'BorrarReservasButton
         '
-        Me.BorrarReservasButton.Image = My.Resources.Resources.Image03
+        Me.BorrarReservasButton.Image = My.Resources.Resources.CUP_2_ventanas
         Me.BorrarReservasButton.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
         Me.BorrarReservasButton.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.BorrarReservasButton.Name = "ToolStripButtonBorrarReservas"

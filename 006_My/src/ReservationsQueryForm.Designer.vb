@@ -457,7 +457,7 @@ Partial Class ReservationsQueryForm
         Me._buttonViewReservation.Cfg05_OrderBySQL = ""
         Me._buttonViewReservation.Cfg06_Enlazado_A_Clave = False
         Me._buttonViewReservation.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me._buttonViewReservation.Image = Global.My.Resources.Resources.Image02
+        Me._buttonViewReservation.Image = Global.My.Resources.Resources.CUP_2
         Me._buttonViewReservation.Location = New System.Drawing.Point(931, 147)
         Me._buttonViewReservation.Name = "VerReserva"
         Me._buttonViewReservation.Size = New System.Drawing.Size(41, 36)

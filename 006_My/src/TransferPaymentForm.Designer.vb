@@ -467,7 +467,7 @@ Partial Class TransferPaymentForm : Inherits CapaUtil.FormBaseVisualConPie
         Me.CancelPaymentButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelPaymentButton.CausesValidation = False
         Me.CancelPaymentButton.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CancelPaymentButton.Image = Global.My.Resources.Resources.Image22
+        Me.CancelPaymentButton.Image = Global.My.Resources.Resources.remove_logo
         Me.CancelPaymentButton.Location = New System.Drawing.Point(281, 5)
         Me.CancelPaymentButton.Name = "BtnAnularPago"
         Me.CancelPaymentButton.Size = New System.Drawing.Size(34, 27)

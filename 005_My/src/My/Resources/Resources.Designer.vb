@@ -570,5 +570,533 @@ Namespace My.Resources
                 Return CType(obj,System.Drawing.Bitmap)
             End Get
         End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property CUP() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("CUP", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property CUP_2() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("CUP_2", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property CUP_2_ventanas() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("CUP_2_ventanas", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property CUP_1() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("CUP_1", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Menos() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("Menos", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property Mas() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("Mas", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property userIcon2020() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("userIcon2020", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_es_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_es_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_de_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_de_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_cn_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_cn_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_gb_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_gb_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_fr_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_fr_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_it_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_it_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_jp_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_jp_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_no_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_no_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_rusia_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_rusia_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_ch_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_ch_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property flag_us_small() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("flag_us_small", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property back_executive_img() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("back_executive_img", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property btn_orange() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("btn_orange", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property btn_blue() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("btn_blue", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property remove_logo() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("remove_logo", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        '''<summary>
+        '''  Busca un recurso adaptado de tipo System.Drawing.Bitmap.
+        '''</summary>
+        Friend ReadOnly Property back_executive_img_fix() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("back_executive_img_fix", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property imgFondoCapital() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("imgFondoCapital", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cln() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cln", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cks() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cks", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ckt() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("ckt", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cku() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cku", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ckv() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("ckv", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ckw() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("ckw", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ckx() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("ckx", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cky() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cky", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property ckz() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("ckz", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cla() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cla", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clb() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clb", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clc() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clc", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cld() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cld", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cle() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cle", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clf() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clf", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clg() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clg", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clh() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clh", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cli() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cli", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clj() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clj", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clk() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clk", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clo() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clo", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clp() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clp", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clq() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clq", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clr() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clr", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cls() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cls", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clt() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clt", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clu() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clu", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clv() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clv", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clw() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clw", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clx() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clx", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cly() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cly", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property clz() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("clz", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cma() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cma", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cmb() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cmb", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cmc() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cmc", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cmd() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cmd", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cme() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cme", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cmf() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cmf", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+        
+        Friend ReadOnly Property cmg() As System.Drawing.Bitmap
+            Get
+                Dim obj As Object = Manager.GetObject("cmg", resourceCulture)
+                Return CType(obj,System.Drawing.Bitmap)
+            End Get
+        End Property
+    End Module
+End Namespace
+
+Namespace My.Resources.Recursos.Imagenes
+
+    Friend Module Imagenes_PNG
+
+        Friend ReadOnly Property FondoGrid32x32GrisAzulado() As System.Drawing.Bitmap
+            Get
+                Return CType(Global.My.Resources.Resources.Manager.GetObject("FondoGrid32x32GrisAzulado", Global.My.Resources.Resources.Culture), System.Drawing.Bitmap)
+            End Get
+        End Property
+
+        Friend ReadOnly Property balanza() As System.Drawing.Bitmap
+            Get
+                Return CType(Global.My.Resources.Resources.Manager.GetObject("balanza", Global.My.Resources.Resources.Culture), System.Drawing.Bitmap)
+            End Get
+        End Property
     End Module
 End Namespace
