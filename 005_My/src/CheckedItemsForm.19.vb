@@ -8,7 +8,7 @@ Partial Class CheckedItemsForm
     ''' rights rather than resetting them. Any _profileKind other than 1, 2, 3, 5, 6, 7, 8, 9, 12 or
     ''' 19 changes nothing. x must be a valid first index of the array.
     ''' </summary>
-    Private Sub ApplyRowPermissions(ByVal x As Integer)
+    Private Sub ApplyFirstListPermissions(ByVal x As Integer)
 
         ' Column numbers are positions, not keys. Inserting an option in the middle of a map moves
         ' every later right up by one. The same right sits at different columns in different

@@ -35,6 +35,7 @@ Partial Public Class CheckedItemsForm
                 AccessRights.CurrentUser.General_Bloquear_Minimizar = _generalAccess(wi, 2)
             End If
             ApplyRowPermissions(wi)
+            ApplyFirstListPermissions(wi)
 
             'Conexiones
             ApplyConnectionAccess(wi)

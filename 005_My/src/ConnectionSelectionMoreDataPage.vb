@@ -17,20 +17,20 @@ Public Class ConnectionSelectionMoreDataPage
 #Region " Implementar Interface "
 
 
-    ReadOnly Property PageView As System.Windows.Forms.Control Implements IControlHost.wgo
+    ReadOnly Property PageView As System.Windows.Forms.Control Implements IControlHost.HostControl
         Get
             Return Me
         End Get
     End Property
 
-    ReadOnly Property CanAdvance As Boolean Implements IControlHost.wgp
+    ReadOnly Property CanAdvance As Boolean Implements IControlHost.IsEnabled
         Get
             ' This page never blocks moving forward, even with no row picked in either grid.
             Return True
         End Get
     End Property
 
-    ReadOnly Property CanGoBack As Boolean Implements IControlHost.wgq
+    ReadOnly Property CanGoBack As Boolean Implements IControlHost.IsVisible
         Get
             ' Going back is refused once ConexionAutomaticaCompleta is True; while it stays False
             ' the user may return.
@@ -38,19 +38,19 @@ Public Class ConnectionSelectionMoreDataPage
         End Get
     End Property
 
-    ReadOnly Property Title As String Implements IControlHost.wgm
+    ReadOnly Property Title As String Implements IControlHost.DisplayName
         Get
             Return UsuarioConexionAutomatica
         End Get
     End Property
 
-    ReadOnly Property Subtitle As String Implements IControlHost.wgn
+    ReadOnly Property Subtitle As String Implements IControlHost.Caption
         Get
             Return PasswordConexionAutomatica
         End Get
     End Property
 
-    ReadOnly Property NextButtonText As String Implements IControlHost.wgr
+    ReadOnly Property NextButtonText As String Implements IControlHost.StatusText
         Get
             Return Nothing
         End Get

@@ -15,45 +15,45 @@ Public Class EmployeeSetupPage
     Private ptIdEmpresa As Decimal
     Private ptLiteralEmpresa As String
 
-    Public ReadOnly Property PageView As System.Windows.Forms.Control Implements IControlHost.wgo
+    Public ReadOnly Property PageView As System.Windows.Forms.Control Implements IControlHost.HostControl
         Get
             Return Me
         End Get
     End Property
 
-    Public ReadOnly Property IsComplete As Boolean Implements IControlHost.wgp
+    Public ReadOnly Property IsComplete As Boolean Implements IControlHost.IsEnabled
         Get
             ' Always False for this page.
             Return False
         End Get
     End Property
 
-    Public ReadOnly Property IsValid As Boolean Implements IControlHost.wgq
+    Public ReadOnly Property IsValid As Boolean Implements IControlHost.IsVisible
         Get
             ' Comprobamos solamente que el Procesamiento Correcto
             Return ptProcesadoCorrecto
         End Get
     End Property
 
-    Public ReadOnly Property Title As String Implements IControlHost.wgm
+    Public ReadOnly Property Title As String Implements IControlHost.DisplayName
         Get
             Return "Configuracion de Empleados"
         End Get
     End Property
 
-    Public ReadOnly Property Description As String Implements IControlHost.wgn
+    Public ReadOnly Property Description As String Implements IControlHost.Caption
         Get
             Return String.Empty
         End Get
     End Property
 
-    Public ReadOnly Property HelpText As String Implements IControlHost.wgr
+    Public ReadOnly Property HelpText As String Implements IControlHost.StatusText
         Get
             Return "Introduzca al menos un empleado"
         End Get
     End Property
 
-    Private Sub InicializarPagina() Implements IControlHost.__nf581dfef8831c1633ffe6f53
+    Private Sub InicializarPagina() Implements IControlHost.Initialize
 
         AddEmployeeButton.VisibleBtn = Visibilidad.Permisos
         RemoveEmployeeButton.VisibleBtn = Visibilidad.Permisos
@@ -64,7 +64,7 @@ Public Class EmployeeSetupPage
     ''' <summary>
     ''' Reset first, so IsValid stays False unless this pass finds at least one listed employee.
     ''' </summary>
-    Private Sub ComprobarUltimoProcesamiento() Implements IControlHost.__n67659e1d72f97ccb643adc44
+    Private Sub ComprobarUltimoProcesamiento() Implements IControlHost.Refresh
 
         ' Reiniciamos el valor que nos indica que el "Ultimo Procesamiento" fue Correcto
         ptProcesadoCorrecto = False
@@ -81,7 +81,7 @@ Public Class EmployeeSetupPage
         End If
     End Sub
 
-    Private Sub ResaltarErrores() Implements IControlHost.__n18ee7070c1f0d51074705149
+    Private Sub ResaltarErrores() Implements IControlHost.Reset
         ' No sabemos Analizar y después Resaltar Errores
     End Sub
 

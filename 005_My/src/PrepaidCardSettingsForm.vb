@@ -52,13 +52,6 @@ Partial Public Class PrepaidCardSettingsForm
     Friend WithEvents Color_TotalComanda_Texto As CapaUtil.TellaNoEditorColor
     Friend WithEvents Label34 As System.Windows.Forms.Label
     Friend WithEvents Color_TotalComanda_Fondo As CapaUtil.TellaNoEditorColor
-    ''' <summary>
-    ''' This field is typed as an Infragistics tab page, so it has to be used with an
-    ''' UltraTabControl. Changing it to a plain Windows Forms type loses that.
-    ''' </summary>
-    Friend WithEvents OrderTabPage As Infragistics.Win.UltraWinTabControl.UltraTabPageControl
-    Friend WithEvents OrderGroupBox As System.Windows.Forms.GroupBox
-    Friend WithEvents OrderPanel As System.Windows.Forms.Panel
     Friend WithEvents OrderTotalLabel As CapaUtil.LabelTotalVending
     Friend WithEvents OrderAddButton As CapaUtil.BotonTextoImagen
     Friend WithEvents OrderRemoveButton As CapaUtil.BotonTextoImagen

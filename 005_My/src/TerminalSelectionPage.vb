@@ -10,39 +10,39 @@ Public Class TerminalSelectionPage
     Private NombreTerminal As String
     Private DescTerminal As String
 
-    Public ReadOnly Property HostControl3() As System.Windows.Forms.Control Implements IControlHost.wgo
+    Public ReadOnly Property HostControl3() As System.Windows.Forms.Control Implements IControlHost.HostControl
         Get
             Return Me
         End Get
     End Property
 
-    Public ReadOnly Property IsCompleted() As Boolean Implements IControlHost.wgp
+    Public ReadOnly Property IsCompleted() As Boolean Implements IControlHost.IsEnabled
         Get
             ' Always true, so this page never keeps the wizard from moving on.
             Return True
         End Get
     End Property
 
-    Public ReadOnly Property IsValid() As Boolean Implements IControlHost.wgq
+    Public ReadOnly Property IsValid() As Boolean Implements IControlHost.IsVisible
         Get
             Return True
         End Get
     End Property
 
-    Public ReadOnly Property PageTitle() As String Implements IControlHost.wgm
+    Public ReadOnly Property PageTitle() As String Implements IControlHost.DisplayName
         Get
             ' Returns the trimmed code typed for the new terminal, not a title.
             Return TerminalCodeTextBox.Text.Trim
         End Get
     End Property
 
-    Public ReadOnly Property TerminalDescription() As String Implements IControlHost.wgn
+    Public ReadOnly Property TerminalDescription() As String Implements IControlHost.Caption
         Get
             Return TerminalDescriptionTextBox.Text.Trim
         End Get
     End Property
 
-    Public ReadOnly Property HelpText() As String Implements IControlHost.wgr
+    Public ReadOnly Property HelpText() As String Implements IControlHost.StatusText
         Get
             If ReferenceTerminalsGrid.ActiveRow IsNot Nothing Then
                 ' Gives back the code of the active reference terminal, or an empty string when no
@@ -119,7 +119,7 @@ Public Class TerminalSelectionPage
     ''' Asigna valores iniciales en los controles
     ''' </summary>
     ''' <remarks></remarks>
-    Public Sub PosicionarControles() Implements IControlHost.__nf581dfef8831c1633ffe6f53, IControlHost.__n67659e1d72f97ccb643adc44, IControlHost.__n18ee7070c1f0d51074705149
+    Public Sub PosicionarControles() Implements IControlHost.Initialize, IControlHost.Refresh, IControlHost.Reset
 
 
     End Sub

@@ -1,6 +1,6 @@
 ''' <summary>
 ''' The base class is declared in the designer part; another Inherits here would conflict.
 ''' </summary>
-Public Class PieChartForm
+Partial Public Class PieChartForm
 
 End Class
